@@ -1,0 +1,56 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Bus_bene_cyear_tblTableAdapter As MONEY_BALANCE_PLANNING.moneyDataSetTableAdapters.bus_bene_cyear_tblTableAdapter
+    Friend WithEvents Arrd_found_dyear_tblBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents Arrd_found_dyear_tblTableAdapter As MONEY_BALANCE_PLANNING.moneyDataSetTableAdapters.arrd_found_dyear_tblTableAdapter
+    Friend WithEvents eme_ano_income_panel As System.Windows.Forms.Panel
+    Friend WithEvents eme_ano_income_group As System.Windows.Forms.GroupBox
+    Friend WithEvents eme_ano_income_chk As System.Windows.Forms.CheckBox
+    Friend WithEvents eme_ano_income_datalist As System.Windows.Forms.DataGridView
+    Friend WithEvents eme_ano_income_all_panel As System.Windows.Forms.Panel
+    Friend WithEvents eme_ano_income_allyear_yen_label As System.Windows.Forms.Label
+    Friend WithEvents eme_ano_income_yearall_yen_label As System.Windows.Forms.Label
+    Friend WithEvents eme_ano_income_yearall As System.Windows.Forms.TextBox
+    Friend WithEvents eme_ano_income_allyear As System.Windows.Forms.TextBox
+    Friend WithEvents eme_ano_income_allyear_label As System.Windows.Forms.Label
+    Friend WithEvents eme_ano_income_yearall_label As System.Windows.Forms.Label
+    Friend WithEvents eme_tmp_income_panel As System.Windows.Forms.Panel
+    Friend WithEvents eme_tmp_income_group As System.Windows.Forms.GroupBox
+    Friend WithEvents eme_tmp_income_chk As System.Windows.Forms.CheckBox
+    Friend WithEvents eme_tmp_income_datalist As System.Windows.Forms.DataGridView
+    Friend WithEvents eme_tmp_income_all_panel As System.Windows.Forms.Panel
+    Friend WithEvents eme_tmp_income_allyear_yen_label As System.Windows.Forms.Label
+    Friend WithEvents eme_tmp_income_yearall_yen_label As System.Windows.Forms.Label
+    Friend WithEvents eme_tmp_income_yearall As System.Windows.Forms.TextBox
+    Friend WithEvents eme_tmp_income_allyear As System.Windows.Forms.TextBox
+    Friend WithEvents eme_tmp_income_allyear_label As System.Windows.Forms.Label
+    Friend WithEvents eme_tmp_income_yearall_label As System.Windows.Forms.Label
+    Friend WithEvents eme_re_interd_panel As System.Windows.Forms.Panel
+    Friend WithEvents eme_re_interd_group As System.Windows.Forms.GroupBox
+    Friend WithEvents eme_re_interd_chk As System.Windows.Forms.CheckBox
+    Friend WithEvents eme_re_interd_datalist As System.Windows.Forms.DataGridView
+    Friend WithEvents eme_re_interd_all_panel As System.Windows.Forms.Panel
+    Friend WithEvents eme_re_interd_allyear_yen_label As System.Windows.Forms.Label
+    Friend WithEvents eme_re_interd_yearall_yen_label As System.Windows.Forms.Label
+    Friend WithEvents eme_re_interd_yearall As System.Windows.Forms.TextBox
+    Friend WithEvents eme_re_interd_allyear As System.Windows.Forms.TextBox
+    Friend WithEvents eme_re_interd_allyear_label As System.Windows.Forms.Label
+    Friend WithEvents eme_re_interd_yearall_label As System.Windows.Forms.Label
+    Friend WithEvents eme_tmp_income_end_panel As System.Windows.Forms.Panel
+    Friend WithEvents eme_soc_ins_panel As System.Windows.Forms.Panel
+    Friend WithEvents eme_soc_ins_group As System.Windows.Forms.GroupBox
+    Friend WithEvents eme_soc_ins_chk As System.Windows.Forms.CheckBox
+    Friend WithEvents eme_soc_ins_datalist As System.Windows.Forms.DataGridView
+    Friend WithEvents eme_soc_ins_all_panel As System.Windows.Forms.Panel
+    Friend WithEvents eme_soc_ins_allyear_yen_label As System.Windows.Forms.Label
+    Friend WithEvents eme_soc_incs_yearall_yen_label As System.Windows.Forms.Label
+    Friend WithEvents eme_soc_ins_yearall As System.Windows.Forms.TextBox
+    Friend WithEvents eme_soc_ins_allyear As System.Windows.Forms.TextBox
+    Friend WithEvents eme_soc_ins_allyear_label As System.Windows.Forms.Label
+    Friend WithEvents eme_soc_ins_yearall_label As System.Windows.Forms.Label
+    Friend WithEvents eme_ano_income_end_panel As System.Windows.Forms.Panel
+    Friend WithEvents eme_tax_panel As System.Windows.Forms.Panel
+    Friend WithEvents eme_tax_group As System.Windows.Forms.GroupBox
+    Friend WithEvents eme_tax_chk As System.Windows.Forms.CheckBox
+End Class

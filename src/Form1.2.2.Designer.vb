@@ -1,0 +1,51 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents back_menu_btn As System.Windows.Forms.Button
+    Friend WithEvents financal_asset_all_panel As System.Windows.Forms.Panel
+    Friend WithEvents financal_asset_all As System.Windows.Forms.TextBox
+    Friend WithEvents financal_asset_all_label As System.Windows.Forms.Label
+    Friend WithEvents financal_asset_datalist As System.Windows.Forms.DataGridView
+    Friend WithEvents loan_end_panel As System.Windows.Forms.Panel
+    Friend WithEvents life_ins_group As System.Windows.Forms.GroupBox
+    Friend WithEvents life_ins_datalist As System.Windows.Forms.DataGridView
+    Friend WithEvents loan_group As System.Windows.Forms.GroupBox
+    Friend WithEvents loan_datalist As System.Windows.Forms.DataGridView
+    Friend WithEvents life_ins_all_panel As System.Windows.Forms.Panel
+    Friend WithEvents life_ins_yearall As System.Windows.Forms.TextBox
+    Friend WithEvents life_ins_yearall_label As System.Windows.Forms.Label
+    Friend WithEvents life_ins_allyear As System.Windows.Forms.TextBox
+    Friend WithEvents life_ins_allyear_label As System.Windows.Forms.Label
+    Friend WithEvents life_ins_end_panel As System.Windows.Forms.Panel
+    Friend WithEvents damage_ins_group As System.Windows.Forms.GroupBox
+    Friend WithEvents damage_ins_datalist As System.Windows.Forms.DataGridView
+    Friend WithEvents damage_ins_all_panel As System.Windows.Forms.Panel
+    Friend WithEvents damage_ins_allyear As System.Windows.Forms.TextBox
+    Friend WithEvents damage_ins_allyear_label As System.Windows.Forms.Label
+    Friend WithEvents damage_ins_yearall As System.Windows.Forms.TextBox
+    Friend WithEvents damage_ins_yearall_label As System.Windows.Forms.Label
+    Friend WithEvents ins_all_panel As System.Windows.Forms.Panel
+    Friend WithEvents ins_allyear As System.Windows.Forms.TextBox
+    Friend WithEvents ins_allyear_label As System.Windows.Forms.Label
+    Friend WithEvents ins_yearall As System.Windows.Forms.TextBox
+    Friend WithEvents ins_yearall_label As System.Windows.Forms.Label
+    Friend WithEvents damage_ins_end_panel As System.Windows.Forms.Panel
+    Friend WithEvents name_fam7 As System.Windows.Forms.Label
+    Friend WithEvents pic_fam7 As System.Windows.Forms.PictureBox
+    Friend WithEvents name_fam6 As System.Windows.Forms.Label
+    Friend WithEvents pic_fam6 As System.Windows.Forms.PictureBox
+    Friend WithEvents name_fam5 As System.Windows.Forms.Label
+    Friend WithEvents pic_fam5 As System.Windows.Forms.PictureBox
+    Friend WithEvents income_tab As System.Windows.Forms.TabPage
+    Friend WithEvents income_tab_panel As System.Windows.Forms.Panel
+    Friend WithEvents tax_panel As System.Windows.Forms.Panel
+    Friend WithEvents soc_ins_panel As System.Windows.Forms.Panel
+    Friend WithEvents ano_income_panel As System.Windows.Forms.Panel
+    Friend WithEvents tmp_income_panel As System.Windows.Forms.Panel
+    Friend WithEvents re_interd_panel As System.Windows.Forms.Panel
+    Friend WithEvents oth_icome_panel As System.Windows.Forms.Panel
+    Friend WithEvents all_income_panel As System.Windows.Forms.Panel
+    Friend WithEvents all_income_group As System.Windows.Forms.GroupBox
+    Friend WithEvents all_income_datalist As System.Windows.Forms.DataGridView
+    Friend WithEvents all_income_all_panel As System.Windows.Forms.Panel
+End Class

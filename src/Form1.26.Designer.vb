@@ -1,0 +1,55 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Schoolmst15BindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents School_mst1_5TableAdapter As MONEY_BALANCE_PLANNING.DataSet1TableAdapters.school_mst1_5TableAdapter
+    Friend WithEvents Schoolmst25BindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents School_mst2_5TableAdapter As MONEY_BALANCE_PLANNING.DataSet1TableAdapters.school_mst2_5TableAdapter
+    Friend WithEvents Schoolmst35BindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents School_mst3_5TableAdapter As MONEY_BALANCE_PLANNING.DataSet1TableAdapters.school_mst3_5TableAdapter
+    Friend WithEvents Schoolmst6BindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents School_mst_6TableAdapter As MONEY_BALANCE_PLANNING.DataSet1TableAdapters.school_mst_6TableAdapter
+    Friend WithEvents Schoolmst7BindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents School_mst_7TableAdapter As MONEY_BALANCE_PLANNING.DataSet1TableAdapters.school_mst_7TableAdapter
+    Friend WithEvents Schoolmst16BindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents School_mst1_6TableAdapter As MONEY_BALANCE_PLANNING.DataSet1TableAdapters.school_mst1_6TableAdapter
+    Friend WithEvents Schoolmst17BindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents School_mst1_7TableAdapter As MONEY_BALANCE_PLANNING.DataSet1TableAdapters.school_mst1_7TableAdapter
+    Friend WithEvents Schoolmst26BindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents School_mst2_6TableAdapter As MONEY_BALANCE_PLANNING.DataSet1TableAdapters.school_mst2_6TableAdapter
+    Friend WithEvents Schoolmst27BindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents School_mst2_7TableAdapter As MONEY_BALANCE_PLANNING.DataSet1TableAdapters.school_mst2_7TableAdapter
+    Friend WithEvents Schoolmst36BindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents School_mst3_6TableAdapter As MONEY_BALANCE_PLANNING.DataSet1TableAdapters.school_mst3_6TableAdapter
+    Friend WithEvents Schoolmst37BindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents School_mst3_7TableAdapter As MONEY_BALANCE_PLANNING.DataSet1TableAdapters.school_mst3_7TableAdapter
+    Friend WithEvents Eme_child_eduyear_tblBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents Eme_child_eduyear_tblTableAdapter As MONEY_BALANCE_PLANNING.moneyDataSetTableAdapters.eme_child_eduyear_tblTableAdapter
+    Friend WithEvents maineme_child_edu_group As System.Windows.Forms.GroupBox
+    Friend WithEvents maineme_chi_edu8 As System.Windows.Forms.Panel
+    Friend WithEvents maineme_chi_edu_all_val_panel8 As System.Windows.Forms.Panel
+    Friend WithEvents maineme_chi_edu_all_vals_label8 As System.Windows.Forms.Label
+    Friend WithEvents maineme_chi_edu_school_val_panel8 As System.Windows.Forms.Panel
+    Friend WithEvents maineme_chi_edu_college_school_val8 As System.Windows.Forms.TextBox
+    Friend WithEvents maineme_chi_edu_mid_school_val8 As System.Windows.Forms.TextBox
+    Friend WithEvents maineme_chi_edu_kind_school_val8 As System.Windows.Forms.TextBox
+    Friend WithEvents maineme_chi_edu_colleges_val_label8 As System.Windows.Forms.Label
+    Friend WithEvents maineme_chi_edu_college_val_det_btn8 As System.Windows.Forms.Button
+    Friend WithEvents maineme_chi_edu_college_val_label8 As System.Windows.Forms.Label
+    Friend WithEvents maineme_chi_edu_high_val_det_btn8 As System.Windows.Forms.Button
+    Friend WithEvents maineme_chi_edu_high_val_label8 As System.Windows.Forms.Label
+    Friend WithEvents maineme_chi_edu_mid_val_det_btn8 As System.Windows.Forms.Button
+    Friend WithEvents maineme_chi_edu_mid_val_label8 As System.Windows.Forms.Label
+    Friend WithEvents maineme_chi_edu_ele_val_det_btn8 As System.Windows.Forms.Button
+    Friend WithEvents maineme_chi_edu_ele_val_label8 As System.Windows.Forms.Label
+    Friend WithEvents maineme_chi_edu_kind_val_det_btn8 As System.Windows.Forms.Button
+    Friend WithEvents maineme_chi_edu_kind_val_label8 As System.Windows.Forms.Label
+    Friend WithEvents maineme_chi_edu_school_val_label8 As System.Windows.Forms.Label
+    Friend WithEvents maineme_chi_edu_area_mno8 As System.Windows.Forms.ComboBox
+    Friend WithEvents maineme_chi_edu_area_label8 As System.Windows.Forms.Label
+    Friend WithEvents maineme_chi_edu_school_type_panel8 As System.Windows.Forms.Panel
+    Friend WithEvents maineme_chi_edu_study_mno8 As System.Windows.Forms.ComboBox
+    Friend WithEvents maineme_chi_edu_colleges_label8 As System.Windows.Forms.Label
+    Friend WithEvents maineme_chi_edu_college_mno8 As System.Windows.Forms.ComboBox
+    Friend WithEvents maineme_chi_edu_high_school_mno8 As System.Windows.Forms.ComboBox
+End Class

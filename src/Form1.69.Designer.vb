@@ -1,0 +1,53 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents mainincchildmar_hopeaidval_colum As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents IdDataGridViewTextBoxColumn38 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents mainincchildmar_family_no_colum As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents mainincchildmar_fami_pat_no_colum As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents mainincchildmar_emergency_pat_no_colum As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ChildmarnoDataGridViewTextBoxColumn3 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents mainemechildmar_fsno_colum As System.Windows.Forms.DataGridViewComboBoxColumn
+    Friend WithEvents mainemechildmar_hopeaidage_colum As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn36 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents mainemechildmar_hopeaidval_colum As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents IdDataGridViewTextBoxColumn28 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents mainemechildmar_family_no_colum As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents mainemechildmar_fami_pat_no_colum As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents mainemechildmar_emergency_pat_no_colum As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ChildmarnoDataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents child_edu_chk As System.Windows.Forms.CheckBox
+    Friend WithEvents maineme_child_edu_chk As System.Windows.Forms.CheckBox
+    Friend WithEvents subeme_child_edu_chk As System.Windows.Forms.CheckBox
+    Friend WithEvents maininc_child_edu_chk As System.Windows.Forms.CheckBox
+    Friend WithEvents subinc_child_edu_chk As System.Windows.Forms.CheckBox
+    Friend WithEvents child_edu_kind_att_label As System.Windows.Forms.Label
+    Friend WithEvents maineme_child_edu_kind_att_label As System.Windows.Forms.Label
+    Friend WithEvents subeme_child_edu_kind_att_label As System.Windows.Forms.Label
+    Friend WithEvents maininc_child_edu_kind_att_label As System.Windows.Forms.Label
+    Friend WithEvents subinc_child_edu_kind_att_label As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents mainemehouse_realestateno_colum As System.Windows.Forms.DataGridViewComboBoxColumn
+    Friend WithEvents mainemehouse_hhitemmno_colum As System.Windows.Forms.DataGridViewComboBoxColumn
+    Friend WithEvents mainemehouse_scheloc_colum As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents mainemehouse_buildtypemno1_colum As System.Windows.Forms.DataGridViewComboBoxColumn
+    Friend WithEvents mainemehouse_buildtypemno2_colum As System.Windows.Forms.DataGridViewComboBoxColumn
+    Friend WithEvents mainemehouse_whoaid_colum As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents mainemehouse_allvalue_colum As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents maineme_house_val As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents maineme_house_all_val As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents IdDataGridViewTextBoxColumn21 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents HousenoDataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents pro_base_date3 As System.Windows.Forms.TextBox
+    Friend WithEvents durablegoods_mno_colum As System.Windows.Forms.DataGridViewComboBoxColumn
+    Friend WithEvents durablegoods_buyschetime_colum As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents durablegoods_buybudget_colum As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents durablegoods_constiming_colum As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents durablegoods_consendage_colum As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents durablegoods_allvalue_colum As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents IdDataGridViewTextBoxColumn14 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents durablegoods_family_no_colum As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents durablegoods_fami_pat_no_colum As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DurablegoodsnoDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents profile_name_colum As System.Windows.Forms.DataGridViewTextBoxColumn
+End Class

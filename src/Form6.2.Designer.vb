@@ -1,0 +1,51 @@
+Partial Class Form6
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents kind_all_panel As System.Windows.Forms.Panel
+    Friend WithEvents kind_all_label As System.Windows.Forms.Label
+    Friend WithEvents kind3_panel As System.Windows.Forms.Panel
+    Friend WithEvents kind3_year_label As System.Windows.Forms.Label
+    Friend WithEvents kind2_panel As System.Windows.Forms.Panel
+    Friend WithEvents kind2_year_label As System.Windows.Forms.Label
+    Friend WithEvents kind1_panel As System.Windows.Forms.Panel
+    Friend WithEvents kind1_year_label As System.Windows.Forms.Label
+    Friend WithEvents kind_data_panel As System.Windows.Forms.Panel
+    Friend WithEvents kind_name As System.Windows.Forms.Label
+    Friend WithEvents kind_ele_panel As System.Windows.Forms.Panel
+    Friend WithEvents child_edu_panel As System.Windows.Forms.Panel
+    Friend WithEvents high_data_panel As System.Windows.Forms.Panel
+    Friend WithEvents high_name As System.Windows.Forms.Label
+    Friend WithEvents high_preuni_panel As System.Windows.Forms.Panel
+    Friend WithEvents mid_data_panel As System.Windows.Forms.Panel
+    Friend WithEvents mid_name As System.Windows.Forms.Label
+    Friend WithEvents ele_data_panel As System.Windows.Forms.Panel
+    Friend WithEvents ele_name As System.Windows.Forms.Label
+    Friend WithEvents high1_panel As System.Windows.Forms.Panel
+    Friend WithEvents high1_year_label As System.Windows.Forms.Label
+    Friend WithEvents mid_ele_panel As System.Windows.Forms.Panel
+    Friend WithEvents mid1_panel As System.Windows.Forms.Panel
+    Friend WithEvents mid_year_label As System.Windows.Forms.Label
+    Friend WithEvents ele4_panel As System.Windows.Forms.Panel
+    Friend WithEvents ele4_year_label As System.Windows.Forms.Label
+    Friend WithEvents high2_panel As System.Windows.Forms.Panel
+    Friend WithEvents high2_year_label As System.Windows.Forms.Label
+    Friend WithEvents ele1_panel As System.Windows.Forms.Panel
+    Friend WithEvents ele1_year_label As System.Windows.Forms.Label
+    Friend WithEvents mid2_panel As System.Windows.Forms.Panel
+    Friend WithEvents mid2_year_label As System.Windows.Forms.Label
+    Friend WithEvents ele5_panel As System.Windows.Forms.Panel
+    Friend WithEvents ele5_year_label As System.Windows.Forms.Label
+    Friend WithEvents high_all_panel As System.Windows.Forms.Panel
+    Friend WithEvents high_all_label As System.Windows.Forms.Label
+    Friend WithEvents ele2_panel As System.Windows.Forms.Panel
+    Friend WithEvents ele2_year_label As System.Windows.Forms.Label
+    Friend WithEvents mid_all_panel As System.Windows.Forms.Panel
+    Friend WithEvents mid_all_label As System.Windows.Forms.Label
+    Friend WithEvents high3_panel As System.Windows.Forms.Panel
+    Friend WithEvents high3_year_label As System.Windows.Forms.Label
+    Friend WithEvents ele_all_panel As System.Windows.Forms.Panel
+    Friend WithEvents ele_all_label As System.Windows.Forms.Label
+    Friend WithEvents mid3_panel As System.Windows.Forms.Panel
+    Friend WithEvents mid3_year_label As System.Windows.Forms.Label
+    Friend WithEvents ele6_panel As System.Windows.Forms.Panel
+End Class

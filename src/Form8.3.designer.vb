@@ -1,0 +1,59 @@
+Partial Class Form8
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents School_mst3TableAdapter As MONEY_BALANCE_PLANNING.DataSet1TableAdapters.school_mst3TableAdapter
+    Friend WithEvents Increase_budget_pay_tblBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents Fam_pat_tblBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents Study_mstTableAdapter As MONEY_BALANCE_PLANNING.DataSet1TableAdapters.study_mstTableAdapter
+    Friend WithEvents Collenge_mstTableAdapter As MONEY_BALANCE_PLANNING.DataSet1TableAdapters.collenge_mstTableAdapter
+    Friend WithEvents Area_mstTableAdapter As MONEY_BALANCE_PLANNING.DataSet1TableAdapters.area_mstTableAdapter
+    Friend WithEvents Fam_stru_tblBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents CollengemstBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents AreamstBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents ele3_panel As System.Windows.Forms.Panel
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents ele3_year_label As System.Windows.Forms.Label
+    Friend WithEvents kind4_year_label As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents ele6_panel As System.Windows.Forms.Panel
+    Friend WithEvents ele6_year_label As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents kind6_panel As System.Windows.Forms.Panel
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents kind6_year_label As System.Windows.Forms.Label
+    Friend WithEvents kind5_year_label As System.Windows.Forms.Label
+    Friend WithEvents kind5_panel As System.Windows.Forms.Panel
+    Friend WithEvents kind4_panel As System.Windows.Forms.Panel
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents income_all_panel As System.Windows.Forms.Panel
+    Friend WithEvents window_close_btn As System.Windows.Forms.Button
+    Friend WithEvents preuni_name As System.Windows.Forms.Label
+    Friend WithEvents preuni_data_panel As System.Windows.Forms.Panel
+    Friend WithEvents uni_name As System.Windows.Forms.Label
+    Friend WithEvents uni_data_panel As System.Windows.Forms.Panel
+    Friend WithEvents uni_preuni_panel As System.Windows.Forms.Panel
+    Friend WithEvents high_data_panel As System.Windows.Forms.Panel
+    Friend WithEvents high_name As System.Windows.Forms.Label
+    Friend WithEvents uni1_panel As System.Windows.Forms.Panel
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents uni1_year_label As System.Windows.Forms.Label
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents uni4_panel As System.Windows.Forms.Panel
+    Friend WithEvents uni4_year_label As System.Windows.Forms.Label
+    Friend WithEvents mid_name As System.Windows.Forms.Label
+    Friend WithEvents high_preuni_panel As System.Windows.Forms.Panel
+    Friend WithEvents mid_data_panel As System.Windows.Forms.Panel
+    Friend WithEvents mid2_panel As System.Windows.Forms.Panel
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents child_edu_panel As System.Windows.Forms.Panel
+    Friend WithEvents preuni4_panel As System.Windows.Forms.Panel
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents preuni4_year_label As System.Windows.Forms.Label
+    Friend WithEvents preuni1_panel As System.Windows.Forms.Panel
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents preuni1_year_label As System.Windows.Forms.Label
+    Friend WithEvents ele_data_panel As System.Windows.Forms.Panel
+    Friend WithEvents ele_name As System.Windows.Forms.Label
+    Friend WithEvents high1_panel As System.Windows.Forms.Panel
+
+End Class

@@ -1,0 +1,522 @@
+Partial Public Class moneyDataSet
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class eme_damage_ins_tblssDataTable
+        Inherits Global.System.Data.TypedTableBase(Of eme_damage_ins_tblssRow)
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event eme_damage_ins_tblssRowDeleting As eme_damage_ins_tblssRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event eme_damage_ins_tblssRowDeleted As eme_damage_ins_tblssRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Overloads Sub Addeme_damage_ins_tblssRow(ByVal row As eme_damage_ins_tblssRow)
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Overloads Function Addeme_damage_ins_tblssRow( _
+                    ByVal family_no As Integer,  _
+                    ByVal fami_pat_no As Integer,  _
+                    ByVal eme_damage_ins_no As Integer,  _
+                    ByVal da_company_mno As String,  _
+                    ByVal da_type_mno As String,  _
+                    ByVal cont_fs_no As String,  _
+                    ByVal insure_fs_no As String,  _
+                    ByVal recipi_fs_no As String,  _
+                    ByVal da_tax_mno As String,  _
+                    ByVal cont_year As Integer,  _
+                    ByVal cont_age As Integer,  _
+                    ByVal payment_period As Integer,  _
+                    ByVal security_amount As Integer,  _
+                    ByVal annual_premium As Decimal,  _
+                    ByVal sel_should_sel_mno As String,  _
+                    ByVal spo_should_sel_mno As String,  _
+                    ByVal sel_incap_sel_mno As String,  _
+                    ByVal spo_incap_sel_mno As String) As eme_damage_ins_tblssRow
+            Dim rowBeingAdded As eme_damage_ins_tblssRow = CType(Me.NewRow,eme_damage_ins_tblssRow)
+            Dim columnValuesArray() As Object = New Object() {Nothing, family_no, fami_pat_no, eme_damage_ins_no, da_company_mno, da_type_mno, cont_fs_no, insure_fs_no, recipi_fs_no, da_tax_mno, cont_year, cont_age, payment_period, security_amount, annual_premium, sel_should_sel_mno, spo_should_sel_mno, sel_incap_sel_mno, spo_incap_sel_mno}
+            rowBeingAdded.ItemArray = columnValuesArray
+            Me.Rows.Add(rowBeingAdded)
+            Return rowBeingAdded
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function FindByid(ByVal id As Integer) As eme_damage_ins_tblssRow
+            Return CType(Me.Rows.Find(New Object() {id}),eme_damage_ins_tblssRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As eme_damage_ins_tblssDataTable = CType(MyBase.Clone,eme_damage_ins_tblssDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New eme_damage_ins_tblssDataTable()
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub InitVars()
+            Me.columnid = MyBase.Columns("id")
+            Me.columnfamily_no = MyBase.Columns("family_no")
+            Me.columnfami_pat_no = MyBase.Columns("fami_pat_no")
+            Me.columneme_damage_ins_no = MyBase.Columns("eme_damage_ins_no")
+            Me.columnda_company_mno = MyBase.Columns("da_company_mno")
+            Me.columnda_type_mno = MyBase.Columns("da_type_mno")
+            Me.columncont_fs_no = MyBase.Columns("cont_fs_no")
+            Me.columninsure_fs_no = MyBase.Columns("insure_fs_no")
+            Me.columnrecipi_fs_no = MyBase.Columns("recipi_fs_no")
+            Me.columnda_tax_mno = MyBase.Columns("da_tax_mno")
+            Me.columncont_year = MyBase.Columns("cont_year")
+            Me.columncont_age = MyBase.Columns("cont_age")
+            Me.columnpayment_period = MyBase.Columns("payment_period")
+            Me.columnsecurity_amount = MyBase.Columns("security_amount")
+            Me.columnannual_premium = MyBase.Columns("annual_premium")
+            Me.columnsel_should_sel_mno = MyBase.Columns("sel_should_sel_mno")
+            Me.columnspo_should_sel_mno = MyBase.Columns("spo_should_sel_mno")
+            Me.columnsel_incap_sel_mno = MyBase.Columns("sel_incap_sel_mno")
+            Me.columnspo_incap_sel_mno = MyBase.Columns("spo_incap_sel_mno")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Private Sub InitClass()
+            Me.columnid = New Global.System.Data.DataColumn("id", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnid)
+            Me.columnfamily_no = New Global.System.Data.DataColumn("family_no", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnfamily_no)
+            Me.columnfami_pat_no = New Global.System.Data.DataColumn("fami_pat_no", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnfami_pat_no)
+            Me.columneme_damage_ins_no = New Global.System.Data.DataColumn("eme_damage_ins_no", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columneme_damage_ins_no)
+            Me.columnda_company_mno = New Global.System.Data.DataColumn("da_company_mno", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnda_company_mno)
+            Me.columnda_type_mno = New Global.System.Data.DataColumn("da_type_mno", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnda_type_mno)
+            Me.columncont_fs_no = New Global.System.Data.DataColumn("cont_fs_no", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columncont_fs_no)
+            Me.columninsure_fs_no = New Global.System.Data.DataColumn("insure_fs_no", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columninsure_fs_no)
+            Me.columnrecipi_fs_no = New Global.System.Data.DataColumn("recipi_fs_no", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnrecipi_fs_no)
+            Me.columnda_tax_mno = New Global.System.Data.DataColumn("da_tax_mno", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnda_tax_mno)
+            Me.columncont_year = New Global.System.Data.DataColumn("cont_year", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columncont_year)
+            Me.columncont_age = New Global.System.Data.DataColumn("cont_age", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columncont_age)
+            Me.columnpayment_period = New Global.System.Data.DataColumn("payment_period", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnpayment_period)
+            Me.columnsecurity_amount = New Global.System.Data.DataColumn("security_amount", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnsecurity_amount)
+            Me.columnannual_premium = New Global.System.Data.DataColumn("annual_premium", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnannual_premium)
+            Me.columnsel_should_sel_mno = New Global.System.Data.DataColumn("sel_should_sel_mno", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnsel_should_sel_mno)
+            Me.columnspo_should_sel_mno = New Global.System.Data.DataColumn("spo_should_sel_mno", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnspo_should_sel_mno)
+            Me.columnsel_incap_sel_mno = New Global.System.Data.DataColumn("sel_incap_sel_mno", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnsel_incap_sel_mno)
+            Me.columnspo_incap_sel_mno = New Global.System.Data.DataColumn("spo_incap_sel_mno", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnspo_incap_sel_mno)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnid}, true))
+            Me.columnid.AutoIncrement = true
+            Me.columnid.AutoIncrementSeed = -1
+            Me.columnid.AutoIncrementStep = -1
+            Me.columnid.AllowDBNull = false
+            Me.columnid.ReadOnly = true
+            Me.columnid.Unique = true
+            Me.columnda_company_mno.MaxLength = 100
+            Me.columnda_type_mno.MaxLength = 100
+            Me.columncont_fs_no.MaxLength = 100
+            Me.columninsure_fs_no.MaxLength = 100
+            Me.columnrecipi_fs_no.MaxLength = 100
+            Me.columnda_tax_mno.MaxLength = 100
+            Me.columnsel_should_sel_mno.MaxLength = 100
+            Me.columnspo_should_sel_mno.MaxLength = 100
+            Me.columnsel_incap_sel_mno.MaxLength = 100
+            Me.columnspo_incap_sel_mno.MaxLength = 100
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function Neweme_damage_ins_tblssRow() As eme_damage_ins_tblssRow
+            Return CType(Me.NewRow,eme_damage_ins_tblssRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New eme_damage_ins_tblssRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(eme_damage_ins_tblssRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent eme_damage_ins_tblssRowChanged(Me, New eme_damage_ins_tblssRowChangeEvent(CType(e.Row,eme_damage_ins_tblssRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent eme_damage_ins_tblssRowChanging(Me, New eme_damage_ins_tblssRowChangeEvent(CType(e.Row,eme_damage_ins_tblssRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent eme_damage_ins_tblssRowDeleted(Me, New eme_damage_ins_tblssRowChangeEvent(CType(e.Row,eme_damage_ins_tblssRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent eme_damage_ins_tblssRowDeleting(Me, New eme_damage_ins_tblssRowChangeEvent(CType(e.Row,eme_damage_ins_tblssRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub Removeeme_damage_ins_tblssRow(ByVal row As eme_damage_ins_tblssRow)
+            Me.Rows.Remove(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+            Dim ds As moneyDataSet = New moneyDataSet()
+            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+            any1.MinOccurs = New Decimal(0)
+            any1.MaxOccurs = Decimal.MaxValue
+            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any1)
+            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+            any2.MinOccurs = New Decimal(1)
+            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any2)
+            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute1.Name = "namespace"
+            attribute1.FixedValue = ds.Namespace
+            type.Attributes.Add(attribute1)
+            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute2.Name = "tableTypeName"
+            attribute2.FixedValue = "eme_damage_ins_tblssDataTable"
+            type.Attributes.Add(attribute2)
+            type.Particle = sequence
+            Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+            If xs.Contains(dsSchema.TargetNamespace) Then
+                Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Try 
+                    Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                    dsSchema.Write(s1)
+                    Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                    Do While schemas.MoveNext
+                        schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                        s2.SetLength(0)
+                        schema.Write(s2)
+                        If (s1.Length = s2.Length) Then
+                            s1.Position = 0
+                            s2.Position = 0
+                            
+                            Do While ((s1.Position <> s1.Length)  _
+                                        AndAlso (s1.ReadByte = s2.ReadByte))
+                                
+                                
+                            Loop
+                            If (s1.Position = s1.Length) Then
+                                Return type
+                            End If
+                        End If
+                        
+                    Loop
+                Finally
+                    If (Not (s1) Is Nothing) Then
+                        s1.Close
+                    End If
+                    If (Not (s2) Is Nothing) Then
+                        s2.Close
+                    End If
+                End Try
+            End If
+            xs.Add(dsSchema)
+            Return type
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable(),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
+    Partial Public Class eme_life_ins_tblssDataTable
+        Inherits Global.System.Data.TypedTableBase(Of eme_life_ins_tblssRow)
+        
+        Private columnid As Global.System.Data.DataColumn
+        
+        Private columnfamily_no As Global.System.Data.DataColumn
+        
+        Private columnfami_pat_no As Global.System.Data.DataColumn
+        
+        Private columneme_life_ins_no As Global.System.Data.DataColumn
+        
+        Private columnli_company_mno As Global.System.Data.DataColumn
+        
+        Private columnli_type_mno As Global.System.Data.DataColumn
+        
+        Private columncont_fs_no As Global.System.Data.DataColumn
+        
+        Private columninsure_fs_no As Global.System.Data.DataColumn
+        
+        Private columnrecipi_fs_no As Global.System.Data.DataColumn
+        
+        Private columnli_tax_mno As Global.System.Data.DataColumn
+        
+        Private columncont_year As Global.System.Data.DataColumn
+        
+        Private columncont_age As Global.System.Data.DataColumn
+        
+        Private columnpayment_period As Global.System.Data.DataColumn
+        
+        Private columnsecurity_amount As Global.System.Data.DataColumn
+        
+        Private columnannual_premium As Global.System.Data.DataColumn
+        
+        Private columnsel_should_sel_mno As Global.System.Data.DataColumn
+        
+        Private columnspo_should_sel_mno As Global.System.Data.DataColumn
+        
+        Private columnsel_incap_sel_mno As Global.System.Data.DataColumn
+        
+        Private columnspo_incap_sel_mno As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "eme_life_ins_tblss"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property idColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnid
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property family_noColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnfamily_no
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property fami_pat_noColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnfami_pat_no
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property eme_life_ins_noColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columneme_life_ins_no
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property li_company_mnoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnli_company_mno
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property li_type_mnoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnli_type_mno
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property cont_fs_noColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columncont_fs_no
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property insure_fs_noColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columninsure_fs_no
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property recipi_fs_noColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnrecipi_fs_no
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property li_tax_mnoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnli_tax_mno
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property cont_yearColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columncont_year
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property cont_ageColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columncont_age
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property payment_periodColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnpayment_period
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property security_amountColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnsecurity_amount
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property annual_premiumColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnannual_premium
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property sel_should_sel_mnoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnsel_should_sel_mno
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property spo_should_sel_mnoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnspo_should_sel_mno
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property sel_incap_sel_mnoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnsel_incap_sel_mno
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property spo_incap_sel_mnoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnspo_incap_sel_mno
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As eme_life_ins_tblssRow
+            Get
+                Return CType(Me.Rows(index),eme_life_ins_tblssRow)
+            End Get
+        End Property
+        
+    End Class
+    
+End Class

@@ -1,0 +1,536 @@
+Partial Public Class moneyDataSet
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class eme_chi_edu_tblRow
+        Inherits Global.System.Data.DataRow
+        
+        Private tableeme_chi_edu_tbl As eme_chi_edu_tblDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property family_no() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableeme_chi_edu_tbl.family_noColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'eme_chi_edu_tbl' にある列 'family_no' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableeme_chi_edu_tbl.family_noColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property fami_pat_no() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableeme_chi_edu_tbl.fami_pat_noColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'eme_chi_edu_tbl' にある列 'fami_pat_no' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableeme_chi_edu_tbl.fami_pat_noColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property emergency_pat_no() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableeme_chi_edu_tbl.emergency_pat_noColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'eme_chi_edu_tbl' にある列 'emergency_pat_no' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableeme_chi_edu_tbl.emergency_pat_noColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property child_edu_no() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableeme_chi_edu_tbl.child_edu_noColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'eme_chi_edu_tbl' にある列 'child_edu_no' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableeme_chi_edu_tbl.child_edu_noColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property child_edu_fs_no() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableeme_chi_edu_tbl.child_edu_fs_noColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'eme_chi_edu_tbl' にある列 'child_edu_fs_no' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableeme_chi_edu_tbl.child_edu_fs_noColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property sch_status_mno() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableeme_chi_edu_tbl.sch_status_mnoColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'eme_chi_edu_tbl' にある列 'sch_status_mno' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableeme_chi_edu_tbl.sch_status_mnoColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property sch_status_grade() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableeme_chi_edu_tbl.sch_status_gradeColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'eme_chi_edu_tbl' にある列 'sch_status_grade' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableeme_chi_edu_tbl.sch_status_gradeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property childcare_year() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableeme_chi_edu_tbl.childcare_yearColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'eme_chi_edu_tbl' にある列 'childcare_year' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableeme_chi_edu_tbl.childcare_yearColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property kind_school_mno() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableeme_chi_edu_tbl.kind_school_mnoColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'eme_chi_edu_tbl' にある列 'kind_school_mno' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableeme_chi_edu_tbl.kind_school_mnoColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property kind_ent_age() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableeme_chi_edu_tbl.kind_ent_ageColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'eme_chi_edu_tbl' にある列 'kind_ent_age' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableeme_chi_edu_tbl.kind_ent_ageColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property kind_school_val() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableeme_chi_edu_tbl.kind_school_valColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'eme_chi_edu_tbl' にある列 'kind_school_val' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableeme_chi_edu_tbl.kind_school_valColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property ele_school_mno() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableeme_chi_edu_tbl.ele_school_mnoColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'eme_chi_edu_tbl' にある列 'ele_school_mno' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableeme_chi_edu_tbl.ele_school_mnoColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property ele_ent_age() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableeme_chi_edu_tbl.ele_ent_ageColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'eme_chi_edu_tbl' にある列 'ele_ent_age' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableeme_chi_edu_tbl.ele_ent_ageColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property ele_school_val() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableeme_chi_edu_tbl.ele_school_valColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'eme_chi_edu_tbl' にある列 'ele_school_val' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableeme_chi_edu_tbl.ele_school_valColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property mid_school_mno() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableeme_chi_edu_tbl.mid_school_mnoColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'eme_chi_edu_tbl' にある列 'mid_school_mno' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableeme_chi_edu_tbl.mid_school_mnoColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property mid_ent_age() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableeme_chi_edu_tbl.mid_ent_ageColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'eme_chi_edu_tbl' にある列 'mid_ent_age' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableeme_chi_edu_tbl.mid_ent_ageColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property mid_school_val() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableeme_chi_edu_tbl.mid_school_valColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'eme_chi_edu_tbl' にある列 'mid_school_val' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableeme_chi_edu_tbl.mid_school_valColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property high_school_mno() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableeme_chi_edu_tbl.high_school_mnoColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'eme_chi_edu_tbl' にある列 'high_school_mno' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableeme_chi_edu_tbl.high_school_mnoColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property high_ent_age() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableeme_chi_edu_tbl.high_ent_ageColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'eme_chi_edu_tbl' にある列 'high_ent_age' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableeme_chi_edu_tbl.high_ent_ageColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property high_school_val() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableeme_chi_edu_tbl.high_school_valColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'eme_chi_edu_tbl' にある列 'high_school_val' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableeme_chi_edu_tbl.high_school_valColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property preuni_school_mno() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableeme_chi_edu_tbl.preuni_school_mnoColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'eme_chi_edu_tbl' にある列 'preuni_school_mno' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableeme_chi_edu_tbl.preuni_school_mnoColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property preuni_ent_age() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableeme_chi_edu_tbl.preuni_ent_ageColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'eme_chi_edu_tbl' にある列 'preuni_ent_age' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableeme_chi_edu_tbl.preuni_ent_ageColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property preuni_school_val() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableeme_chi_edu_tbl.preuni_school_valColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'eme_chi_edu_tbl' にある列 'preuni_school_val' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableeme_chi_edu_tbl.preuni_school_valColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property collenge_mno() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableeme_chi_edu_tbl.collenge_mnoColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'eme_chi_edu_tbl' にある列 'collenge_mno' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableeme_chi_edu_tbl.collenge_mnoColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property study_mno() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableeme_chi_edu_tbl.study_mnoColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'eme_chi_edu_tbl' にある列 'study_mno' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableeme_chi_edu_tbl.study_mnoColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property area_mno() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableeme_chi_edu_tbl.area_mnoColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'eme_chi_edu_tbl' にある列 'area_mno' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableeme_chi_edu_tbl.area_mnoColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property univ_ent_age() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableeme_chi_edu_tbl.univ_ent_ageColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'eme_chi_edu_tbl' にある列 'univ_ent_age' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableeme_chi_edu_tbl.univ_ent_ageColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property univ_school_val() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableeme_chi_edu_tbl.univ_school_valColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'eme_chi_edu_tbl' にある列 'univ_school_val' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableeme_chi_edu_tbl.univ_school_valColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property kind1_val() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableeme_chi_edu_tbl.kind1_valColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'eme_chi_edu_tbl' にある列 'kind1_val' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableeme_chi_edu_tbl.kind1_valColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property kind2_val() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableeme_chi_edu_tbl.kind2_valColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'eme_chi_edu_tbl' にある列 'kind2_val' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableeme_chi_edu_tbl.kind2_valColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property kind3_val() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableeme_chi_edu_tbl.kind3_valColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'eme_chi_edu_tbl' にある列 'kind3_val' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableeme_chi_edu_tbl.kind3_valColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property kind4_val() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableeme_chi_edu_tbl.kind4_valColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'eme_chi_edu_tbl' にある列 'kind4_val' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableeme_chi_edu_tbl.kind4_valColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property kind5_val() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableeme_chi_edu_tbl.kind5_valColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'eme_chi_edu_tbl' にある列 'kind5_val' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableeme_chi_edu_tbl.kind5_valColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property kind6_val() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableeme_chi_edu_tbl.kind6_valColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'eme_chi_edu_tbl' にある列 'kind6_val' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableeme_chi_edu_tbl.kind6_valColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property ele1_val() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableeme_chi_edu_tbl.ele1_valColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'eme_chi_edu_tbl' にある列 'ele1_val' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableeme_chi_edu_tbl.ele1_valColumn) = value
+            End Set
+        End Property
+        
+    End Class
+    
+End Class

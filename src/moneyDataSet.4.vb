@@ -1,0 +1,2 @@
+Partial Class moneyDataSet
+End Class
