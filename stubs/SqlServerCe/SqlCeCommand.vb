@@ -7,9 +7,10 @@
 '   ParameterDirection.Input, True, 0, 0, "column", DataRowVersion.Current, Nothing) (the generated shape),
 '   or Parameters.Add / AddWithValue. The names pass through to SQLite.
 ' - Types: SqlDbType.Int/BigInt bind as integers, Bit as 0/1, Decimal/Money as exact numbers, Float/Real
-'   as doubles, DateTime as "yyyy-MM-dd HH:mm:ss" text, NVarChar/NText as text. Reading, the declared
-'   column types of money.sql decide: INTEGER gives Long, NUMERIC gives Decimal, TEXT gives String,
-'   DATETIME gives Date; Fill converts them into the typed DataTable's column types.
+'   as doubles, DateTime as ISO 8601 text, NVarChar/NText as text (a Date value given to an NVarChar
+'   parameter becomes its ToString() text). Reading, the declared column types of money.sql decide:
+'   INTEGER gives Long, NUMERIC gives Decimal, TEXT gives String, DATETIME gives Date; an expression
+'   (COUNT, SUM, MAX ...) gives Long or Double. Fill converts them into the typed DataTable's column types.
 ' - New ids: "@@IDENTITY" in a CommandText is read as SQLite's last_insert_rowid() (same connection).
 '   DbDataAdapter.Update refreshes a row from the first record its command returns when UpdatedRowSource
 '   is Both (the default) or FirstReturnedRecord, so an InsertCommand of the form
