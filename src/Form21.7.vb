@@ -544,7 +544,7 @@ Partial Public Class Form21
             ' ① the following year.
             ans_sum = sum_val(w - base_year) - sum_val35(w - base_year)
             sum_val1(w - base_year) = ans_sum
-            Me.dg_f.Item(w - base_year, 21).Value = Math.Round(ans_sum, 0, MidpointRounding.AwayFromZero)
+            Me.dg_f.Item(CInt(w - base_year), 21).Value = Math.Round(ans_sum, 0, MidpointRounding.AwayFromZero)
         Next
 
         Dim fin_asset_tbl50 As moneyDataSet.fin_assetyear_tblDataTable
