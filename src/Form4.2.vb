@@ -110,8 +110,8 @@ Partial Public Class Form4
         ' quotient, and the conversion then throws OverflowException.
         r_basic_pension2 = r_pre_premium_mon2 _
                             * (r_all_premium_mon2 _
-                            + r_half_premium_mon2 * 2 / 6 _
-                            + r_zero_premium_mon2 * 4 / 6) _
+                            + r_half_premium_mon2 * 4 / 6 _
+                            + r_zero_premium_mon2 * 2 / 6) _
                             / (r_join_able_year2 * 12)
 
         ' Both basic-pension methods write base_pension_text, so the one called last decides the
