@@ -27,6 +27,21 @@ Public Class ShapeContainer
         If Parent IsNot Nothing Then SendToBack()
     End Sub
 
+    ''' <summary>
+    ''' フォームの拡大縮小 (AutoScaleMode) に合わせて、線の座標も拡大縮小する。
+    ''' </summary>
+    Protected Overrides Sub ScaleControl(ByVal factor As System.Drawing.SizeF, ByVal specified As BoundsSpecified)
+        MyBase.ScaleControl(factor, specified)
+        If (specified And BoundsSpecified.Location) = 0 Then Return
+        For Each item As Shape In _shapes
+            Dim line As LineShape = TryCast(item, LineShape)
+            If line IsNot Nothing Then
+                line.X1 = CInt(line.X1 * factor.Width) : line.X2 = CInt(line.X2 * factor.Width)
+                line.Y1 = CInt(line.Y1 * factor.Height) : line.Y2 = CInt(line.Y2 * factor.Height)
+            End If
+        Next
+    End Sub
+
     Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
         MyBase.OnPaint(e)
         For Each item As Shape In _shapes
