@@ -2015,4 +2015,17 @@ INSERT INTO future_pay_tbl (family_no, fami_pat_no, future_pay_no, future_pay_na
     (1, 4, 3, 'お子様の教育', 0),
     (1, 5, 3, 'お子様の教育', 0);
 
+-- the public pension calculation (Form4) of the client (1) and the spouse (2) in each pattern
+INSERT INTO pension_cal_tbl (family_no, fami_pat_no, fs_type_no, pre_mon_base_val, join_able_year, all_premium_mon, half_premium_mon, zero_premium_mon, qua_premium_mon, thqua_premium_mon, base_pension, employ_pension) VALUES
+    (1, 1, '1', 780900, 40, 0, 0, 0, 0, 0, 0, 0),
+    (1, 1, '2', 780900, 40, 0, 0, 0, 0, 0, 0, 0),
+    (1, 2, '1', 780900, 40, 0, 0, 0, 0, 0, 0, 0),
+    (1, 2, '2', 780900, 40, 0, 0, 0, 0, 0, 0, 0),
+    (1, 3, '1', 780900, 40, 0, 0, 0, 0, 0, 0, 0),
+    (1, 3, '2', 780900, 40, 0, 0, 0, 0, 0, 0, 0),
+    (1, 4, '1', 780900, 40, 0, 0, 0, 0, 0, 0, 0),
+    (1, 4, '2', 780900, 40, 0, 0, 0, 0, 0, 0, 0),
+    (1, 5, '1', 780900, 40, 0, 0, 0, 0, 0, 0, 0),
+    (1, 5, '2', 780900, 40, 0, 0, 0, 0, 0, 0, 0);
+
 COMMIT;
