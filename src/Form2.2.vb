@@ -332,7 +332,7 @@ Partial Public Class Form2
         help_label.Text = "移動を選択すると、詳細情報を編集できます。編集を選択すると、パターン名を編集できます。複製を選択すると、同じ内容がコピーされます。"
     End Sub
 
-    Private Sub Form2_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub Form2_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' Only a close started by the user takes this path. Other close reasons skip the cleanup.
         Select Case e.CloseReason
             Case CloseReason.UserClosing
@@ -348,7 +348,7 @@ Partial Public Class Form2
         End Select
     End Sub
 
-    Private Sub closing_month_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub closing_month_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles closing_month.Leave
         ' Empty text is skipped silently and the stored month stays as it was. Non-numeric text
         ' only shows a message and is not saved.
         If IsDBNull(closing_month.Text) = False Then

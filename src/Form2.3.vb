@@ -5,7 +5,7 @@ Partial Public Class Form2
     ''' Exports the selected family's rows to the chosen .opd file. The file ends up holding the
     ''' encrypted data under the original .opd name.
     ''' </summary>
-    Private Sub dataOut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub dataOut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dataOut.Click
         Dim SaveFileDialog1 As New SaveFileDialog
         SaveFileDialog1.Filter = "opdファイル(*.opd)|*.opd"
         SaveFileDialog1.FileName = "output"
@@ -37,7 +37,7 @@ Partial Public Class Form2
     ''' Imports an encrypted .opd file, switches to the last family in family_tbl and reloads every
     ''' pattern table for it.
     ''' </summary>
-    Private Sub dataRead_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub dataRead_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dataRead.Click
         ' データベースへの接続
         Dim conn As SqlServerCe.SqlCeConnection = New SqlServerCe.SqlCeConnection
         Dim comm As SqlServerCe.SqlCeCommand = conn.CreateCommand
