@@ -161,7 +161,7 @@ Partial Public Class DataSet1
     '''</summary>
     <Global.System.Serializable(),  _
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
-    Public Class change_mst3DataTable
+    Partial Public Class change_mst3DataTable
         Inherits Global.System.Data.TypedTableBase(Of change_mst3Row)
         
         Private columnchange_mno As Global.System.Data.DataColumn

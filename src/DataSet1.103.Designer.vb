@@ -6,7 +6,7 @@ Partial Public Class DataSet1
     
     <Global.System.Serializable(),  _
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
-    Public Class sch_status_mst6_4DataTable
+    Partial Public Class sch_status_mst6_4DataTable
         Inherits Global.System.Data.TypedTableBase(Of sch_status_mst6_4Row)
         
         Private columnsch_status_mno As Global.System.Data.DataColumn

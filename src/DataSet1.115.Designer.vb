@@ -79,7 +79,7 @@ Partial Public Class DataSet1
     '''</summary>
     <Global.System.Serializable(),  _
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
-    Public Class study_mst5_2DataTable
+    Partial Public Class study_mst5_2DataTable
         Inherits Global.System.Data.TypedTableBase(Of study_mst5_2Row)
         
         Private columnstudy_mno As Global.System.Data.DataColumn

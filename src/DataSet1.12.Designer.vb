@@ -166,7 +166,7 @@ Partial Public Class DataSet1
     '''</summary>
     <Global.System.Serializable(),  _
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
-    Public Class change_mstDataTable
+    Partial Public Class change_mstDataTable
         Inherits Global.System.Data.TypedTableBase(Of change_mstRow)
         
         Private columnchange_mno As Global.System.Data.DataColumn

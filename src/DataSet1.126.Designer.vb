@@ -145,7 +145,7 @@ Partial Public Class DataSet1
     '''</summary>
     <Global.System.Serializable(),  _
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
-    Public Class study_mst2_4DataTable
+    Partial Public Class study_mst2_4DataTable
         Inherits Global.System.Data.TypedTableBase(Of study_mst2_4Row)
         
         Private columnstudy_mno As Global.System.Data.DataColumn

@@ -9,7 +9,7 @@ Partial Public Class DataSet1
     '''</summary>
     <Global.System.Serializable(),  _
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
-    Public Class collenge_mst1_2DataTable
+    Partial Public Class collenge_mst1_2DataTable
         Inherits Global.System.Data.TypedTableBase(Of collenge_mst1_2Row)
         
         Private columncollenge_mno As Global.System.Data.DataColumn

@@ -6,7 +6,7 @@ Partial Public Class DataSet1
     
     <Global.System.Serializable(),  _
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
-    Public Class collenge_mst_3DataTable
+    Partial Public Class collenge_mst_3DataTable
         Inherits Global.System.Data.TypedTableBase(Of collenge_mst_3Row)
         
         Private columncollenge_mno As Global.System.Data.DataColumn

@@ -156,7 +156,7 @@ Partial Public Class DataSet1
     '''</summary>
     <Global.System.Serializable(),  _
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
-    Public Class collenge_mst6_3DataTable
+    Partial Public Class collenge_mst6_3DataTable
         Inherits Global.System.Data.TypedTableBase(Of collenge_mst6_3Row)
         
         Private columncollenge_mno As Global.System.Data.DataColumn

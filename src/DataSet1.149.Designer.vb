@@ -79,7 +79,7 @@ Partial Public Class DataSet1
     '''</summary>
     <Global.System.Serializable(),  _
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
-    Public Class collenge_mst2_4DataTable
+    Partial Public Class collenge_mst2_4DataTable
         Inherits Global.System.Data.TypedTableBase(Of collenge_mst2_4Row)
         
         Private columncollenge_mno As Global.System.Data.DataColumn

@@ -79,7 +79,7 @@ Partial Public Class DataSet1
     '''</summary>
     <Global.System.Serializable(),  _
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
-    Public Class prepara_mst4DataTable
+    Partial Public Class prepara_mst4DataTable
         Inherits Global.System.Data.TypedTableBase(Of prepara_mst4Row)
         
         Private columnprepara_mno As Global.System.Data.DataColumn

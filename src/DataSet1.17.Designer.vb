@@ -121,7 +121,7 @@ Partial Public Class DataSet1
     '''</summary>
     <Global.System.Serializable(),  _
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
-    Public Class prepara_mst7DataTable
+    Partial Public Class prepara_mst7DataTable
         Inherits Global.System.Data.TypedTableBase(Of prepara_mst7Row)
         
         Private columnprepara_mno As Global.System.Data.DataColumn

@@ -156,7 +156,7 @@ Partial Public Class DataSet1
     '''</summary>
     <Global.System.Serializable(),  _
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
-    Public Class school_mst_se3DataTable
+    Partial Public Class school_mst_se3DataTable
         Inherits Global.System.Data.TypedTableBase(Of school_mst_se3Row)
         
         Private columnschool_mno As Global.System.Data.DataColumn

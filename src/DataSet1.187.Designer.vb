@@ -79,7 +79,7 @@ Partial Public Class DataSet1
     '''</summary>
     <Global.System.Serializable(),  _
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
-    Public Class school_mst_se7_1DataTable
+    Partial Public Class school_mst_se7_1DataTable
         Inherits Global.System.Data.TypedTableBase(Of school_mst_se7_1Row)
         
         Private columnschool_mno As Global.System.Data.DataColumn

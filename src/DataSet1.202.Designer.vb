@@ -6,7 +6,7 @@ Partial Public Class DataSet1
     '''</summary>
     <Global.System.Serializable(),  _
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
-    Public Class school_mst_mi6DataTable
+    Partial Public Class school_mst_mi6DataTable
         Inherits Global.System.Data.TypedTableBase(Of school_mst_mi6Row)
         
         Private columnschool_mno As Global.System.Data.DataColumn

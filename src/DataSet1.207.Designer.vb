@@ -6,7 +6,7 @@ Partial Public Class DataSet1
     
     <Global.System.Serializable(),  _
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
-    Public Class school_mst_mi5_1DataTable
+    Partial Public Class school_mst_mi5_1DataTable
         Inherits Global.System.Data.TypedTableBase(Of school_mst_mi5_1Row)
         
         Private columnschool_mno As Global.System.Data.DataColumn

@@ -6,7 +6,7 @@ Partial Public Class DataSet1
     
     <Global.System.Serializable(),  _
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
-    Public Class school_mst_mi_3DataTable
+    Partial Public Class school_mst_mi_3DataTable
         Inherits Global.System.Data.TypedTableBase(Of school_mst_mi_3Row)
         
         Private columnschool_mno As Global.System.Data.DataColumn

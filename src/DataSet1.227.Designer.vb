@@ -9,7 +9,7 @@ Partial Public Class DataSet1
     '''</summary>
     <Global.System.Serializable(),  _
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
-    Public Class school_mst_si1_1DataTable
+    Partial Public Class school_mst_si1_1DataTable
         Inherits Global.System.Data.TypedTableBase(Of school_mst_si1_1Row)
         
         Private columnschool_mno As Global.System.Data.DataColumn

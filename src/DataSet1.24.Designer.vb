@@ -6,7 +6,7 @@ Partial Public Class DataSet1
     
     <Global.System.Serializable(),  _
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
-    Public Class yubin_tblDataTable
+    Partial Public Class yubin_tblDataTable
         Inherits Global.System.Data.TypedTableBase(Of yubin_tblRow)
         
         Private columnid As Global.System.Data.DataColumn

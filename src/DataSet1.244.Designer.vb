@@ -37,7 +37,7 @@ Partial Public Class DataSet1
     '''<summary>
     '''Represents strongly named DataRow class.
     '''</summary>
-    Public Class collenge_mstRow
+    Partial Public Class collenge_mstRow
         Inherits Global.System.Data.DataRow
         
         Private tablecollenge_mst As collenge_mstDataTable
@@ -91,7 +91,7 @@ Partial Public Class DataSet1
     '''<summary>
     '''Represents strongly named DataRow class.
     '''</summary>
-    Public Class school_mstRow
+    Partial Public Class school_mstRow
         Inherits Global.System.Data.DataRow
         
         Private tableschool_mst As school_mstDataTable
@@ -145,7 +145,7 @@ Partial Public Class DataSet1
     '''<summary>
     '''Represents strongly named DataRow class.
     '''</summary>
-    Public Class study_mstRow
+    Partial Public Class study_mstRow
         Inherits Global.System.Data.DataRow
         
         Private tablestudy_mst As study_mstDataTable
@@ -199,7 +199,7 @@ Partial Public Class DataSet1
     '''<summary>
     '''Represents strongly named DataRow class.
     '''</summary>
-    Public Class school_mst1Row
+    Partial Public Class school_mst1Row
         Inherits Global.System.Data.DataRow
         
         Private tableschool_mst1 As school_mst1DataTable
@@ -253,7 +253,7 @@ Partial Public Class DataSet1
     '''<summary>
     '''Represents strongly named DataRow class.
     '''</summary>
-    Public Class school_mst2Row
+    Partial Public Class school_mst2Row
         Inherits Global.System.Data.DataRow
         
         Private tableschool_mst2 As school_mst2DataTable
@@ -307,7 +307,7 @@ Partial Public Class DataSet1
     '''<summary>
     '''Represents strongly named DataRow class.
     '''</summary>
-    Public Class school_mst3Row
+    Partial Public Class school_mst3Row
         Inherits Global.System.Data.DataRow
         
         Private tableschool_mst3 As school_mst3DataTable

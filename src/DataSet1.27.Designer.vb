@@ -79,7 +79,7 @@ Partial Public Class DataSet1
     '''</summary>
     <Global.System.Serializable(),  _
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
-    Public Class sch_status_mst4DataTable
+    Partial Public Class sch_status_mst4DataTable
         Inherits Global.System.Data.TypedTableBase(Of sch_status_mst4Row)
         
         Private columnsch_status_mno As Global.System.Data.DataColumn

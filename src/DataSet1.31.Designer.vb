@@ -156,7 +156,7 @@ Partial Public Class DataSet1
     '''</summary>
     <Global.System.Serializable(),  _
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
-    Public Class study_mst3DataTable
+    Partial Public Class study_mst3DataTable
         Inherits Global.System.Data.TypedTableBase(Of study_mst3Row)
         
         Private columnstudy_mno As Global.System.Data.DataColumn

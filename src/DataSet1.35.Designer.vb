@@ -177,7 +177,7 @@ Partial Public Class DataSet1
     '''</summary>
     <Global.System.Serializable(),  _
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
-    Public Class area_mst2DataTable
+    Partial Public Class area_mst2DataTable
         Inherits Global.System.Data.TypedTableBase(Of area_mst2Row)
         
         Private columnarea_mno As Global.System.Data.DataColumn

@@ -6,7 +6,7 @@ Partial Public Class DataSet1
     '''</summary>
     <Global.System.Serializable(),  _
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
-    Public Class area_mst6DataTable
+    Partial Public Class area_mst6DataTable
         Inherits Global.System.Data.TypedTableBase(Of area_mst6Row)
         
         Private columnarea_mno As Global.System.Data.DataColumn

@@ -112,7 +112,7 @@ Partial Public Class DataSet1
     '''</summary>
     <Global.System.Serializable(),  _
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
-    Public Class school_mst1_4DataTable
+    Partial Public Class school_mst1_4DataTable
         Inherits Global.System.Data.TypedTableBase(Of school_mst1_4Row)
         
         Private columnschool_mno As Global.System.Data.DataColumn

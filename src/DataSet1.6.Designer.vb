@@ -166,7 +166,7 @@ Partial Public Class DataSet1
     '''</summary>
     <Global.System.Serializable(),  _
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
-    Public Class change_mst9DataTable
+    Partial Public Class change_mst9DataTable
         Inherits Global.System.Data.TypedTableBase(Of change_mst9Row)
         
         Private columnchange_mno As Global.System.Data.DataColumn

@@ -155,7 +155,7 @@ Partial Public Class DataSet1
     '''</summary>
     <Global.System.Serializable(),  _
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
-    Public Class area_mst1_1DataTable
+    Partial Public Class area_mst1_1DataTable
         Inherits Global.System.Data.TypedTableBase(Of area_mst1_1Row)
         
         Private columnarea_mno As Global.System.Data.DataColumn

@@ -6,7 +6,7 @@ Partial Public Class DataSet1
     
     <Global.System.Serializable(),  _
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
-    Public Class area_mst2_1DataTable
+    Partial Public Class area_mst2_1DataTable
         Inherits Global.System.Data.TypedTableBase(Of area_mst2_1Row)
         
         Private columnarea_mno As Global.System.Data.DataColumn

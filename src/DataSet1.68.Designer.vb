@@ -112,7 +112,7 @@ Partial Public Class DataSet1
     '''</summary>
     <Global.System.Serializable(),  _
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
-    Public Class area_mst_2DataTable
+    Partial Public Class area_mst_2DataTable
         Inherits Global.System.Data.TypedTableBase(Of area_mst_2Row)
         
         Private columnarea_mno As Global.System.Data.DataColumn

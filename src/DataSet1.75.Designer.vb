@@ -79,7 +79,7 @@ Partial Public Class DataSet1
     '''</summary>
     <Global.System.Serializable(),  _
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
-    Public Class area_mst2_3DataTable
+    Partial Public Class area_mst2_3DataTable
         Inherits Global.System.Data.TypedTableBase(Of area_mst2_3Row)
         
         Private columnarea_mno As Global.System.Data.DataColumn

@@ -103,7 +103,7 @@ Partial Public Class DataSet1
     '''</summary>
     <Global.System.Serializable(),  _
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
-    Public Class area_mst5_3DataTable
+    Partial Public Class area_mst5_3DataTable
         Inherits Global.System.Data.TypedTableBase(Of area_mst5_3Row)
         
         Private columnarea_mno As Global.System.Data.DataColumn

@@ -158,7 +158,7 @@ Partial Public Class DataSet1
     '''</summary>
     <Global.System.Serializable(),  _
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
-    Public Class change_mst6DataTable
+    Partial Public Class change_mst6DataTable
         Inherits Global.System.Data.TypedTableBase(Of change_mst6Row)
         
         Private columnchange_mno As Global.System.Data.DataColumn

@@ -169,7 +169,7 @@ Partial Public Class DataSet1
     '''</summary>
     <Global.System.Serializable(),  _
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
-    Public Class area_mst4_4DataTable
+    Partial Public Class area_mst4_4DataTable
         Inherits Global.System.Data.TypedTableBase(Of area_mst4_4Row)
         
         Private columnarea_mno As Global.System.Data.DataColumn

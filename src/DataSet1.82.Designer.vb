@@ -3,7 +3,7 @@ Partial Public Class DataSet1
     
     <Global.System.Serializable(),  _
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
-    Public Class area_mst3_4DataTable
+    Partial Public Class area_mst3_4DataTable
         Inherits Global.System.Data.TypedTableBase(Of area_mst3_4Row)
         
         Private columnarea_mno As Global.System.Data.DataColumn

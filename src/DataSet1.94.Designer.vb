@@ -112,7 +112,7 @@ Partial Public Class DataSet1
     '''</summary>
     <Global.System.Serializable(),  _
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
-    Public Class sch_status_mst5_2DataTable
+    Partial Public Class sch_status_mst5_2DataTable
         Inherits Global.System.Data.TypedTableBase(Of sch_status_mst5_2Row)
         
         Private columnsch_status_mno As Global.System.Data.DataColumn

@@ -454,7 +454,7 @@ Partial Public Class moneyDataSet
     '''<summary>
     '''Represents strongly named DataRow class.
     '''</summary>
-    Public Class relation_mstRow
+    Partial Public Class relation_mstRow
         Inherits Global.System.Data.DataRow
         
         Private tablerelation_mst As relation_mstDataTable

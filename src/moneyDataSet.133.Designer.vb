@@ -79,7 +79,7 @@ Partial Public Class moneyDataSet
     '''</summary>
     <Global.System.Serializable(),  _
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
-    Public Class yesno_mst1DataTable
+    Partial Public Class yesno_mst1DataTable
         Inherits Global.System.Data.TypedTableBase(Of yesno_mst1Row)
         
         Private columnyesno_mno As Global.System.Data.DataColumn

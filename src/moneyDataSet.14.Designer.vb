@@ -79,7 +79,7 @@ Partial Public Class moneyDataSet
     '''</summary>
     <Global.System.Serializable(),  _
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
-    Public Class house_rep_mstDataTable
+    Partial Public Class house_rep_mstDataTable
         Inherits Global.System.Data.TypedTableBase(Of house_rep_mstRow)
         
         Private columnhouse_rep_mno As Global.System.Data.DataColumn

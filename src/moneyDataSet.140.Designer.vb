@@ -79,7 +79,7 @@ Partial Public Class moneyDataSet
     '''</summary>
     <Global.System.Serializable(),  _
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
-    Public Class eme_leisure_tblDataTable
+    Partial Public Class eme_leisure_tblDataTable
         Inherits Global.System.Data.TypedTableBase(Of eme_leisure_tblRow)
         
         Private columnid As Global.System.Data.DataColumn

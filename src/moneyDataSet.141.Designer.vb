@@ -3,7 +3,7 @@ Partial Public Class moneyDataSet
     
     <Global.System.Serializable(),  _
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
-    Public Class eme_leisure_tbl1DataTable
+    Partial Public Class eme_leisure_tbl1DataTable
         Inherits Global.System.Data.TypedTableBase(Of eme_leisure_tbl1Row)
         
         Private columnid As Global.System.Data.DataColumn

@@ -3,7 +3,7 @@ Partial Public Class moneyDataSet
     
     <Global.System.Serializable(),  _
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
-    Public Class from_to_tblDataTable
+    Partial Public Class from_to_tblDataTable
         Inherits Global.System.Data.TypedTableBase(Of from_to_tblRow)
         
         Private columnid As Global.System.Data.DataColumn

@@ -121,7 +121,7 @@ Partial Public Class moneyDataSet
     '''</summary>
     <Global.System.Serializable(),  _
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
-    Public Class li_company_mstDataTable
+    Partial Public Class li_company_mstDataTable
         Inherits Global.System.Data.TypedTableBase(Of li_company_mstRow)
         
         Private columnli_company_mno As Global.System.Data.DataColumn

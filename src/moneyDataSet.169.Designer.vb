@@ -9,7 +9,7 @@ Partial Public Class moneyDataSet
     '''</summary>
     <Global.System.Serializable(),  _
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
-    Public Class ano_income_mstDataTable
+    Partial Public Class ano_income_mstDataTable
         Inherits Global.System.Data.TypedTableBase(Of ano_income_mstRow)
         
         Private columnano_income_mno As Global.System.Data.DataColumn

@@ -1,7 +1,7 @@
 Partial Public Class moneyDataSet
     Inherits Global.System.Data.DataSet
     
-    Public Class da_company_mstRow
+    Partial Public Class da_company_mstRow
         Inherits Global.System.Data.DataRow
         
         Private tableda_company_mst As da_company_mstDataTable
@@ -55,7 +55,7 @@ Partial Public Class moneyDataSet
     '''<summary>
     '''Represents strongly named DataRow class.
     '''</summary>
-    Public Class child_mar_tblRow
+    Partial Public Class child_mar_tblRow
         Inherits Global.System.Data.DataRow
         
         Private tablechild_mar_tbl As child_mar_tblDataTable

@@ -256,7 +256,7 @@ Partial Public Class moneyDataSet
     '''<summary>
     '''Represents strongly named DataRow class.
     '''</summary>
-    Public Class eme_chi_mar_tblRow
+    Partial Public Class eme_chi_mar_tblRow
         Inherits Global.System.Data.DataRow
         
         Private tableeme_chi_mar_tbl As eme_chi_mar_tblDataTable

@@ -214,7 +214,7 @@ Partial Public Class moneyDataSet
     '''<summary>
     '''Represents strongly named DataRow class.
     '''</summary>
-    Public Class eme_chi_mar_tbl2Row
+    Partial Public Class eme_chi_mar_tbl2Row
         Inherits Global.System.Data.DataRow
         
         Private tableeme_chi_mar_tbl2 As eme_chi_mar_tbl2DataTable

@@ -9,7 +9,7 @@ Partial Public Class moneyDataSet
     '''</summary>
     <Global.System.Serializable(),  _
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
-    Public Class re_interd_mstDataTable
+    Partial Public Class re_interd_mstDataTable
         Inherits Global.System.Data.TypedTableBase(Of re_interd_mstRow)
         
         Private columnre_interd_mno As Global.System.Data.DataColumn

@@ -16,7 +16,7 @@ Partial Public Class moneyDataSet
     '''<summary>
     '''Represents strongly named DataRow class.
     '''</summary>
-    Public Class all_incomeyear_tblRow
+    Partial Public Class all_incomeyear_tblRow
         Inherits Global.System.Data.DataRow
         
         Private tableall_incomeyear_tbl As all_incomeyear_tblDataTable
@@ -232,7 +232,7 @@ Partial Public Class moneyDataSet
     '''<summary>
     '''Represents strongly named DataRow class.
     '''</summary>
-    Public Class oth_incomeyear_tblRow
+    Partial Public Class oth_incomeyear_tblRow
         Inherits Global.System.Data.DataRow
         
         Private tableoth_incomeyear_tbl As oth_incomeyear_tblDataTable

@@ -145,7 +145,7 @@ Partial Public Class moneyDataSet
     '''<summary>
     '''Represents strongly named DataRow class.
     '''</summary>
-    Public Class child_maryear_tblRow
+    Partial Public Class child_maryear_tblRow
         Inherits Global.System.Data.DataRow
         
         Private tablechild_maryear_tbl As child_maryear_tblDataTable

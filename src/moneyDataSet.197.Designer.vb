@@ -115,7 +115,7 @@ Partial Public Class moneyDataSet
     '''<summary>
     '''Represents strongly named DataRow class.
     '''</summary>
-    Public Class re_interdyear_tblRow
+    Partial Public Class re_interdyear_tblRow
         Inherits Global.System.Data.DataRow
         
         Private tablere_interdyear_tbl As re_interdyear_tblDataTable

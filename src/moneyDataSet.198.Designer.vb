@@ -202,7 +202,7 @@ Partial Public Class moneyDataSet
     '''<summary>
     '''Represents strongly named DataRow class.
     '''</summary>
-    Public Class arrd_found_dyear_tblRow
+    Partial Public Class arrd_found_dyear_tblRow
         Inherits Global.System.Data.DataRow
         
         Private tablearrd_found_dyear_tbl As arrd_found_dyear_tblDataTable

@@ -25,7 +25,7 @@ Partial Public Class moneyDataSet
     '''<summary>
     '''Represents strongly named DataRow class.
     '''</summary>
-    Public Class bus_bene_cyear_tblRow
+    Partial Public Class bus_bene_cyear_tblRow
         Inherits Global.System.Data.DataRow
         
         Private tablebus_bene_cyear_tbl As bus_bene_cyear_tblDataTable

@@ -79,7 +79,7 @@ Partial Public Class moneyDataSet
     '''</summary>
     <Global.System.Serializable(),  _
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
-    Public Class tmp_income_mstDataTable
+    Partial Public Class tmp_income_mstDataTable
         Inherits Global.System.Data.TypedTableBase(Of tmp_income_mstRow)
         
         Private columntmp_income_mno As Global.System.Data.DataColumn

@@ -220,7 +220,7 @@ Partial Public Class moneyDataSet
     '''<summary>
     '''Represents strongly named DataRow class.
     '''</summary>
-    Public Class eme_damage_insyear_tblRow
+    Partial Public Class eme_damage_insyear_tblRow
         Inherits Global.System.Data.DataRow
         
         Private tableeme_damage_insyear_tbl As eme_damage_insyear_tblDataTable

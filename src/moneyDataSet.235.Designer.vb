@@ -19,7 +19,7 @@ Partial Public Class moneyDataSet
     '''<summary>
     '''Represents strongly named DataRow class.
     '''</summary>
-    Public Class eme_leisure_tblRow
+    Partial Public Class eme_leisure_tblRow
         Inherits Global.System.Data.DataRow
         
         Private tableeme_leisure_tbl As eme_leisure_tblDataTable

@@ -53,7 +53,7 @@ Partial Public Class moneyDataSet
     '''<summary>
     '''Represents strongly named DataRow class.
     '''</summary>
-    Public Class eme_leisure_tbl2Row
+    Partial Public Class eme_leisure_tbl2Row
         Inherits Global.System.Data.DataRow
         
         Private tableeme_leisure_tbl2 As eme_leisure_tbl2DataTable

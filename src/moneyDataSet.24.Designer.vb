@@ -9,7 +9,7 @@ Partial Public Class moneyDataSet
     '''</summary>
     <Global.System.Serializable(),  _
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
-    Public Class child_mar_tblDataTable
+    Partial Public Class child_mar_tblDataTable
         Inherits Global.System.Data.TypedTableBase(Of child_mar_tblRow)
         
         Private columnid As Global.System.Data.DataColumn

@@ -79,7 +79,7 @@ Partial Public Class moneyDataSet
     '''</summary>
     <Global.System.Serializable(),  _
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
-    Public Class all_income_tblDataTable
+    Partial Public Class all_income_tblDataTable
         Inherits Global.System.Data.TypedTableBase(Of all_income_tblRow)
         
         Private columnid As Global.System.Data.DataColumn

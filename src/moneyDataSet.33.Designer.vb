@@ -9,7 +9,7 @@ Partial Public Class moneyDataSet
     '''</summary>
     <Global.System.Serializable(),  _
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
-    Public Class oth_income_tblDataTable
+    Partial Public Class oth_income_tblDataTable
         Inherits Global.System.Data.TypedTableBase(Of oth_income_tblRow)
         
         Private columnid As Global.System.Data.DataColumn

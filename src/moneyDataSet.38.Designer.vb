@@ -94,7 +94,7 @@ Partial Public Class moneyDataSet
     '''</summary>
     <Global.System.Serializable(),  _
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
-    Public Class hou_yc_tblDataTable
+    Partial Public Class hou_yc_tblDataTable
         Inherits Global.System.Data.TypedTableBase(Of hou_yc_tblRow)
         
         Private columnid As Global.System.Data.DataColumn

@@ -9,7 +9,7 @@ Partial Public Class moneyDataSet
     '''</summary>
     <Global.System.Serializable(),  _
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
-    Public Class family_tblDataTable
+    Partial Public Class family_tblDataTable
         Inherits Global.System.Data.TypedTableBase(Of family_tblRow)
         
         Private columnid As Global.System.Data.DataColumn

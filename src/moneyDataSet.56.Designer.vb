@@ -94,7 +94,7 @@ Partial Public Class moneyDataSet
     '''</summary>
     <Global.System.Serializable(),  _
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
-    Public Class taxyear_tblDataTable
+    Partial Public Class taxyear_tblDataTable
         Inherits Global.System.Data.TypedTableBase(Of taxyear_tblRow)
         
         Private columnid As Global.System.Data.DataColumn

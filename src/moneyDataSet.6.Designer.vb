@@ -159,7 +159,7 @@ Partial Public Class moneyDataSet
     '''</summary>
     <Global.System.Serializable(),  _
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
-    Public Class asset_mstDataTable
+    Partial Public Class asset_mstDataTable
         Inherits Global.System.Data.TypedTableBase(Of asset_mstRow)
         
         Private columnasset_mno As Global.System.Data.DataColumn

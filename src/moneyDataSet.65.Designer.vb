@@ -103,7 +103,7 @@ Partial Public Class moneyDataSet
     '''</summary>
     <Global.System.Serializable(),  _
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
-    Public Class child_eduyear_tblDataTable
+    Partial Public Class child_eduyear_tblDataTable
         Inherits Global.System.Data.TypedTableBase(Of child_eduyear_tblRow)
         
         Private columnid As Global.System.Data.DataColumn

@@ -6,7 +6,7 @@ Partial Public Class moneyDataSet
     
     <Global.System.Serializable(),  _
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
-    Public Class re_interdyear_tblDataTable
+    Partial Public Class re_interdyear_tblDataTable
         Inherits Global.System.Data.TypedTableBase(Of re_interdyear_tblRow)
         
         Private columnid As Global.System.Data.DataColumn

@@ -3,7 +3,7 @@ Partial Public Class moneyDataSet
     
     <Global.System.Serializable(),  _
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
-    Public Class surpen_fai_tblDataTable
+    Partial Public Class surpen_fai_tblDataTable
         Inherits Global.System.Data.TypedTableBase(Of surpen_fai_tblRow)
         
         Private columnid As Global.System.Data.DataColumn

@@ -85,7 +85,7 @@ Partial Public Class moneyDataSet
     '''</summary>
     <Global.System.Serializable(),  _
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
-    Public Class increase_budget_in_tblDataTable
+    Partial Public Class increase_budget_in_tblDataTable
         Inherits Global.System.Data.TypedTableBase(Of increase_budget_in_tblRow)
         
         Private columnid As Global.System.Data.DataColumn

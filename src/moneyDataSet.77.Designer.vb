@@ -9,7 +9,7 @@ Partial Public Class moneyDataSet
     '''</summary>
     <Global.System.Serializable(),  _
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
-    Public Class increase_budget_pay_tblDataTable
+    Partial Public Class increase_budget_pay_tblDataTable
         Inherits Global.System.Data.TypedTableBase(Of increase_budget_pay_tblRow)
         
         Private columnid As Global.System.Data.DataColumn

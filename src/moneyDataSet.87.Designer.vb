@@ -100,7 +100,7 @@ Partial Public Class moneyDataSet
     '''</summary>
     <Global.System.Serializable(),  _
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
-    Public Class arrd_found_c1year_tblDataTable
+    Partial Public Class arrd_found_c1year_tblDataTable
         Inherits Global.System.Data.TypedTableBase(Of arrd_found_c1year_tblRow)
         
         Private columnid As Global.System.Data.DataColumn

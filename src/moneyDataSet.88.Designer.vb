@@ -6,7 +6,7 @@ Partial Public Class moneyDataSet
     
     <Global.System.Serializable(),  _
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
-    Public Class arrd_found_c2year_tblDataTable
+    Partial Public Class arrd_found_c2year_tblDataTable
         Inherits Global.System.Data.TypedTableBase(Of arrd_found_c2year_tblRow)
         
         Private columnid As Global.System.Data.DataColumn

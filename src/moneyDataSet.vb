@@ -105,7 +105,7 @@ Partial Public Class moneyDataSet
     '''</summary>
     <Global.System.Serializable(), _
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")> _
-    Public Class future_inc_tblDataTable
+    Partial Public Class future_inc_tblDataTable
         Inherits Global.System.Data.TypedTableBase(Of future_inc_tblRow)
 
         Private columnid As Global.System.Data.DataColumn
