@@ -11311,21 +11311,6 @@ Partial Public Class moneyDataSet
             MyBase.Columns.Add(Me.columnstart_date)
             Me.columnnet_id = New Global.System.Data.DataColumn("net_id", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnnet_id)
-            Me.columnversion_number.MaxLength = 100
-            Me.columnupdate_date.MaxLength = 100
-            Me.columndegree.MaxLength = 100
-            Me.columnfp_name.MaxLength = 100
-            Me.columnexpress.MaxLength = 100
-            Me.columnadress.MaxLength = 100
-            Me.columntel.MaxLength = 100
-            Me.columnfax.MaxLength = 100
-            Me.columnmail.MaxLength = 100
-            Me.columnurl.MaxLength = 100
-            Me.columnstore.MaxLength = 100
-            Me.columnstatus_flg.MaxLength = 100
-            Me.columnpass.MaxLength = 100
-            Me.columnstart_date.MaxLength = 100
-            Me.columnnet_id.MaxLength = 100
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
