@@ -172,7 +172,7 @@ Namespace moneyDataSetTableAdapters
             Me._commandCollection(1).Connection = Me.Connection
             Me._commandCollection(1).CommandText = "SELECT SUM(all_incomeno) AS all_incomeno, [year], SUM([values]) AS [values] FROM all_incomeyear_tbl "& _ 
                 "WHERE (family_no = @family_no) AND (fami_pat_no = @fami_pat_no) AND ([year] >= @from_year) AND ([yea"& _ 
-                "r] <= @to_year) AND ([all_in_type_no] LIKE N'本人%') GROUP BY [year] ORDER BY [year]"
+                "r] <= @to_year) AND ([all_in_type_no] LIKE '本人%') GROUP BY [year] ORDER BY [year]"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(1).Parameters.Add("@family_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(1).Parameters.Add("@fami_pat_no", Global.System.Data.SqlDbType.Int)
@@ -182,7 +182,7 @@ Namespace moneyDataSetTableAdapters
             Me._commandCollection(2).Connection = Me.Connection
             Me._commandCollection(2).CommandText = "SELECT SUM(all_incomeno) AS all_incomeno, [year], SUM([values]) AS [values] FROM all_incomeyear_tbl "& _ 
                 "WHERE (family_no = @family_no) AND (fami_pat_no = @fami_pat_no) AND ([year] >= @from_year) AND ([yea"& _ 
-                "r] <= @to_year) AND ([all_in_type_no] LIKE N'配偶者%') GROUP BY [year] ORDER BY [year]"
+                "r] <= @to_year) AND ([all_in_type_no] LIKE '配偶者%') GROUP BY [year] ORDER BY [year]"
             Me._commandCollection(2).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(2).Parameters.Add("@family_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(2).Parameters.Add("@fami_pat_no", Global.System.Data.SqlDbType.Int)

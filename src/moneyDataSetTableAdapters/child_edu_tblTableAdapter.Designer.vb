@@ -2012,8 +2012,10 @@ Namespace moneyDataSetTableAdapters
                 "childcare_year, kind_school_mno, kind_ent_age, kind_school_val, ele_school_mno, ele_ent_age, ele_sch"& _ 
                 "ool_val, mid_school_mno, mid_ent_age, mid_school_val, high_school_mno, high_ent_age, high_school_val"& _ 
                 ", preuni_school_mno, preuni_ent_age, preuni_school_val, collenge_mno, study_mno, area_mno, univ_ent_"& _ 
-                "age, univ_school_val, upall_val, all_val FROM child_edu_tbl WHERE (family_no = @family_no) AND (fami"& _ 
-                "_pat_no = @fami_pat_no) AND (child_edu_no = 1)"
+                "age, univ_school_val, upall_val, all_val, (SELECT age FROM fam_stru_tbl WHERE (fam_stru_tbl.family_n"& _ 
+                "o = child_edu_tbl.family_no) AND (fam_stru_tbl.fami_pat_no = child_edu_tbl.fami_pat_no) AND (fam_str"& _ 
+                "u_tbl.fam_name = child_edu_tbl.child_edu_fs_no)) AS age FROM child_edu_tbl WHERE (family_no = @famil"& _ 
+                "y_no) AND (fami_pat_no = @fami_pat_no) AND (child_edu_no = 1)"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(0).Parameters.Add("@family_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(0).Parameters.Add("@fami_pat_no", Global.System.Data.SqlDbType.Int)
@@ -2318,8 +2320,10 @@ Namespace moneyDataSetTableAdapters
                 "childcare_year, kind_school_mno, kind_ent_age, kind_school_val, ele_school_mno, ele_ent_age, ele_sch"& _ 
                 "ool_val, mid_school_mno, mid_ent_age, mid_school_val, high_school_mno, high_ent_age, high_school_val"& _ 
                 ", preuni_school_mno, preuni_ent_age, preuni_school_val, collenge_mno, study_mno, area_mno, univ_ent_"& _ 
-                "age, univ_school_val, all_val, upall_val FROM child_edu_tbl WHERE (family_no = @family_no) AND (fami"& _ 
-                "_pat_no = @fami_pat_no) AND (child_edu_no = 2)"
+                "age, univ_school_val, all_val, upall_val, (SELECT age FROM fam_stru_tbl WHERE (fam_stru_tbl.family_n"& _ 
+                "o = child_edu_tbl.family_no) AND (fam_stru_tbl.fami_pat_no = child_edu_tbl.fami_pat_no) AND (fam_str"& _ 
+                "u_tbl.fam_name = child_edu_tbl.child_edu_fs_no)) AS age FROM child_edu_tbl WHERE (family_no = @famil"& _ 
+                "y_no) AND (fami_pat_no = @fami_pat_no) AND (child_edu_no = 2)"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(0).Parameters.Add("@family_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(0).Parameters.Add("@fami_pat_no", Global.System.Data.SqlDbType.Int)
@@ -2624,8 +2628,10 @@ Namespace moneyDataSetTableAdapters
                 "childcare_year, kind_school_mno, kind_ent_age, kind_school_val, ele_school_mno, ele_ent_age, ele_sch"& _ 
                 "ool_val, mid_school_mno, mid_ent_age, mid_school_val, high_school_mno, high_ent_age, high_school_val"& _ 
                 ", preuni_school_mno, preuni_ent_age, preuni_school_val, collenge_mno, study_mno, area_mno, univ_ent_"& _ 
-                "age, univ_school_val, all_val, upall_val FROM child_edu_tbl WHERE (family_no = @family_no) AND (fami"& _ 
-                "_pat_no = @fami_pat_no) AND (child_edu_no = 3)"
+                "age, univ_school_val, all_val, upall_val, (SELECT age FROM fam_stru_tbl WHERE (fam_stru_tbl.family_n"& _ 
+                "o = child_edu_tbl.family_no) AND (fam_stru_tbl.fami_pat_no = child_edu_tbl.fami_pat_no) AND (fam_str"& _ 
+                "u_tbl.fam_name = child_edu_tbl.child_edu_fs_no)) AS age FROM child_edu_tbl WHERE (family_no = @famil"& _ 
+                "y_no) AND (fami_pat_no = @fami_pat_no) AND (child_edu_no = 3)"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(0).Parameters.Add("@family_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(0).Parameters.Add("@fami_pat_no", Global.System.Data.SqlDbType.Int)
@@ -2930,8 +2936,10 @@ Namespace moneyDataSetTableAdapters
                 "childcare_year, kind_school_mno, kind_ent_age, kind_school_val, ele_school_mno, ele_ent_age, ele_sch"& _ 
                 "ool_val, mid_school_mno, mid_ent_age, mid_school_val, high_school_mno, high_ent_age, high_school_val"& _ 
                 ", preuni_school_mno, preuni_ent_age, preuni_school_val, collenge_mno, study_mno, area_mno, univ_ent_"& _ 
-                "age, univ_school_val, all_val, upall_val FROM child_edu_tbl WHERE (family_no = @family_no) AND (fami"& _ 
-                "_pat_no = @fami_pat_no) AND (child_edu_no = 4)"
+                "age, univ_school_val, all_val, upall_val, (SELECT age FROM fam_stru_tbl WHERE (fam_stru_tbl.family_n"& _ 
+                "o = child_edu_tbl.family_no) AND (fam_stru_tbl.fami_pat_no = child_edu_tbl.fami_pat_no) AND (fam_str"& _ 
+                "u_tbl.fam_name = child_edu_tbl.child_edu_fs_no)) AS age FROM child_edu_tbl WHERE (family_no = @famil"& _ 
+                "y_no) AND (fami_pat_no = @fami_pat_no) AND (child_edu_no = 4)"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(0).Parameters.Add("@family_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(0).Parameters.Add("@fami_pat_no", Global.System.Data.SqlDbType.Int)
@@ -3236,8 +3244,10 @@ Namespace moneyDataSetTableAdapters
                 "childcare_year, kind_school_mno, kind_ent_age, kind_school_val, ele_school_mno, ele_ent_age, ele_sch"& _ 
                 "ool_val, mid_school_mno, mid_ent_age, mid_school_val, high_school_mno, high_ent_age, high_school_val"& _ 
                 ", preuni_school_mno, preuni_ent_age, preuni_school_val, collenge_mno, study_mno, area_mno, univ_ent_"& _ 
-                "age, univ_school_val, all_val, upall_val FROM child_edu_tbl WHERE (family_no = @family_no) AND (fami"& _ 
-                "_pat_no = @fami_pat_no) AND (child_edu_no = 5)"
+                "age, univ_school_val, all_val, upall_val, (SELECT age FROM fam_stru_tbl WHERE (fam_stru_tbl.family_n"& _ 
+                "o = child_edu_tbl.family_no) AND (fam_stru_tbl.fami_pat_no = child_edu_tbl.fami_pat_no) AND (fam_str"& _ 
+                "u_tbl.fam_name = child_edu_tbl.child_edu_fs_no)) AS age FROM child_edu_tbl WHERE (family_no = @famil"& _ 
+                "y_no) AND (fami_pat_no = @fami_pat_no) AND (child_edu_no = 5)"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(0).Parameters.Add("@family_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(0).Parameters.Add("@fami_pat_no", Global.System.Data.SqlDbType.Int)
@@ -3542,8 +3552,10 @@ Namespace moneyDataSetTableAdapters
                 "childcare_year, kind_school_mno, kind_ent_age, kind_school_val, ele_school_mno, ele_ent_age, ele_sch"& _ 
                 "ool_val, mid_school_mno, mid_ent_age, mid_school_val, high_school_mno, high_ent_age, high_school_val"& _ 
                 ", preuni_school_mno, preuni_ent_age, preuni_school_val, collenge_mno, study_mno, area_mno, univ_ent_"& _ 
-                "age, univ_school_val, all_val, upall_val FROM child_edu_tbl WHERE (family_no = @family_no) AND (fami"& _ 
-                "_pat_no = @fami_pat_no) AND (child_edu_no = 6)"
+                "age, univ_school_val, all_val, upall_val, (SELECT age FROM fam_stru_tbl WHERE (fam_stru_tbl.family_n"& _ 
+                "o = child_edu_tbl.family_no) AND (fam_stru_tbl.fami_pat_no = child_edu_tbl.fami_pat_no) AND (fam_str"& _ 
+                "u_tbl.fam_name = child_edu_tbl.child_edu_fs_no)) AS age FROM child_edu_tbl WHERE (family_no = @famil"& _ 
+                "y_no) AND (fami_pat_no = @fami_pat_no) AND (child_edu_no = 6)"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(0).Parameters.Add("@family_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(0).Parameters.Add("@fami_pat_no", Global.System.Data.SqlDbType.Int)
@@ -3848,8 +3860,10 @@ Namespace moneyDataSetTableAdapters
                 "childcare_year, kind_school_mno, kind_ent_age, kind_school_val, ele_school_mno, ele_ent_age, ele_sch"& _ 
                 "ool_val, mid_school_mno, mid_ent_age, mid_school_val, high_school_mno, high_ent_age, high_school_val"& _ 
                 ", preuni_school_mno, preuni_ent_age, preuni_school_val, collenge_mno, study_mno, area_mno, univ_ent_"& _ 
-                "age, univ_school_val, all_val, upall_val FROM child_edu_tbl WHERE (family_no = @family_no) AND (fami"& _ 
-                "_pat_no = @fami_pat_no) AND (child_edu_no = 7)"
+                "age, univ_school_val, all_val, upall_val, (SELECT age FROM fam_stru_tbl WHERE (fam_stru_tbl.family_n"& _ 
+                "o = child_edu_tbl.family_no) AND (fam_stru_tbl.fami_pat_no = child_edu_tbl.fami_pat_no) AND (fam_str"& _ 
+                "u_tbl.fam_name = child_edu_tbl.child_edu_fs_no)) AS age FROM child_edu_tbl WHERE (family_no = @famil"& _ 
+                "y_no) AND (fami_pat_no = @fami_pat_no) AND (child_edu_no = 7)"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(0).Parameters.Add("@family_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(0).Parameters.Add("@fami_pat_no", Global.System.Data.SqlDbType.Int)
@@ -4154,8 +4168,10 @@ Namespace moneyDataSetTableAdapters
                 "childcare_year, kind_school_mno, kind_ent_age, kind_school_val, ele_school_mno, ele_ent_age, ele_sch"& _ 
                 "ool_val, mid_school_mno, mid_ent_age, mid_school_val, high_school_mno, high_ent_age, high_school_val"& _ 
                 ", preuni_school_mno, preuni_ent_age, preuni_school_val, collenge_mno, study_mno, area_mno, univ_ent_"& _ 
-                "age, univ_school_val, all_val, upall_val FROM child_edu_tbl WHERE (family_no = @family_no) AND (fami"& _ 
-                "_pat_no = @fami_pat_no) AND (child_edu_no = 8)"
+                "age, univ_school_val, all_val, upall_val, (SELECT age FROM fam_stru_tbl WHERE (fam_stru_tbl.family_n"& _ 
+                "o = child_edu_tbl.family_no) AND (fam_stru_tbl.fami_pat_no = child_edu_tbl.fami_pat_no) AND (fam_str"& _ 
+                "u_tbl.fam_name = child_edu_tbl.child_edu_fs_no)) AS age FROM child_edu_tbl WHERE (family_no = @famil"& _ 
+                "y_no) AND (fami_pat_no = @fami_pat_no) AND (child_edu_no = 8)"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(0).Parameters.Add("@family_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(0).Parameters.Add("@fami_pat_no", Global.System.Data.SqlDbType.Int)
@@ -4618,8 +4634,10 @@ Namespace moneyDataSetTableAdapters
                 "_upval, kind4_upval, kind5_upval, kind6_upval, ele1_upval, ele2_upval, ele3_upval, ele4_upval, ele5_"& _ 
                 "upval, ele6_upval, mid1_upval, mid2_upval, mid3_upval, high1_upval, high2_upval, high3_upval, preuni"& _ 
                 "1_upval, preuni2_upval, preuni3_upval, preuni4_upval, preuni5_upval, preuni6_upval, uni1_upval, uni2"& _ 
-                "_upval, uni3_upval, uni4_upval, uni5_upval, uni6_upval FROM child_edu_tbl WHERE (family_no = @family"& _ 
-                "_no) AND (fami_pat_no = @fami_pat_no)"
+                "_upval, uni3_upval, uni4_upval, uni5_upval, uni6_upval, (SELECT age FROM fam_stru_tbl WHERE (fam_str"& _ 
+                "u_tbl.family_no = child_edu_tbl.family_no) AND (fam_stru_tbl.fami_pat_no = child_edu_tbl.fami_pat_no"& _ 
+                ") AND (fam_stru_tbl.fam_name = child_edu_tbl.child_edu_fs_no)) AS age FROM child_edu_tbl WHERE (fami"& _ 
+                "ly_no = @family_no) AND (fami_pat_no = @fami_pat_no)"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(0).Parameters.Add("@family_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(0).Parameters.Add("@fami_pat_no", Global.System.Data.SqlDbType.Int)

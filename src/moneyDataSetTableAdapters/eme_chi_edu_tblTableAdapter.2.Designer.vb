@@ -228,8 +228,11 @@ Namespace moneyDataSetTableAdapters
                 "childcare_year, kind_school_mno, kind_ent_age, kind_school_val, ele_school_mno, ele_ent_age, ele_sch"& _ 
                 "ool_val, mid_school_mno, mid_ent_age, mid_school_val, high_school_mno, high_ent_age, high_school_val"& _ 
                 ", preuni_school_mno, preuni_ent_age, preuni_school_val, collenge_mno, study_mno, area_mno, univ_ent_"& _ 
-                "age, univ_school_val, emergency_pat_no, all_val, upall_val FROM eme_chi_edu_tbl WHERE (family_no = @"& _ 
-                "family_no) AND (fami_pat_no = @fami_pat_no) AND (emergency_pat_no = 4) AND (child_edu_no = 7)"
+                "age, univ_school_val, emergency_pat_no, all_val, upall_val, (SELECT age FROM fam_stru_tbl WHERE (fam"& _ 
+                "_stru_tbl.family_no = eme_chi_edu_tbl.family_no) AND (fam_stru_tbl.fami_pat_no = eme_chi_edu_tbl.fam"& _ 
+                "i_pat_no) AND (fam_stru_tbl.fam_name = eme_chi_edu_tbl.child_edu_fs_no)) AS age FROM eme_chi_edu_tbl"& _ 
+                " WHERE (family_no = @family_no) AND (fami_pat_no = @fami_pat_no) AND (emergency_pat_no = 4) AND (chi"& _ 
+                "ld_edu_no = 7)"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(0).Parameters.Add("@family_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(0).Parameters.Add("@fami_pat_no", Global.System.Data.SqlDbType.Int)
@@ -537,8 +540,11 @@ Namespace moneyDataSetTableAdapters
                 "childcare_year, kind_school_mno, kind_ent_age, kind_school_val, ele_school_mno, ele_ent_age, ele_sch"& _ 
                 "ool_val, mid_school_mno, mid_ent_age, mid_school_val, high_school_mno, high_ent_age, high_school_val"& _ 
                 ", preuni_school_mno, preuni_ent_age, preuni_school_val, collenge_mno, study_mno, area_mno, univ_ent_"& _ 
-                "age, univ_school_val, emergency_pat_no, all_val, upall_val FROM eme_chi_edu_tbl WHERE (family_no = @"& _ 
-                "family_no) AND (fami_pat_no = @fami_pat_no) AND (emergency_pat_no = 4) AND (child_edu_no = 8)"
+                "age, univ_school_val, emergency_pat_no, all_val, upall_val, (SELECT age FROM fam_stru_tbl WHERE (fam"& _ 
+                "_stru_tbl.family_no = eme_chi_edu_tbl.family_no) AND (fam_stru_tbl.fami_pat_no = eme_chi_edu_tbl.fam"& _ 
+                "i_pat_no) AND (fam_stru_tbl.fam_name = eme_chi_edu_tbl.child_edu_fs_no)) AS age FROM eme_chi_edu_tbl"& _ 
+                " WHERE (family_no = @family_no) AND (fami_pat_no = @fami_pat_no) AND (emergency_pat_no = 4) AND (chi"& _ 
+                "ld_edu_no = 8)"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(0).Parameters.Add("@family_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(0).Parameters.Add("@fami_pat_no", Global.System.Data.SqlDbType.Int)
@@ -1005,8 +1011,10 @@ Namespace moneyDataSetTableAdapters
                 "_upval, kind4_upval, kind5_upval, kind6_upval, ele1_upval, ele2_upval, ele3_upval, ele4_upval, ele5_"& _ 
                 "upval, ele6_upval, mid1_upval, mid2_upval, mid3_upval, high1_upval, high2_upval, high3_upval, preuni"& _ 
                 "1_upval, preuni2_upval, preuni3_upval, preuni4_upval, preuni5_upval, preuni6_upval, uni1_upval, uni2"& _ 
-                "_upval, uni3_upval, uni4_upval, uni5_upval, uni6_upval, emergency_pat_no FROM eme_chi_edu_tbl WHERE "& _ 
-                "(family_no = @family_no) AND (fami_pat_no = @fami_pat_no)"
+                "_upval, uni3_upval, uni4_upval, uni5_upval, uni6_upval, emergency_pat_no, (SELECT age FROM fam_stru_"& _ 
+                "tbl WHERE (fam_stru_tbl.family_no = eme_chi_edu_tbl.family_no) AND (fam_stru_tbl.fami_pat_no = eme_c"& _ 
+                "hi_edu_tbl.fami_pat_no) AND (fam_stru_tbl.fam_name = eme_chi_edu_tbl.child_edu_fs_no)) AS age FROM e"& _ 
+                "me_chi_edu_tbl WHERE (family_no = @family_no) AND (fami_pat_no = @fami_pat_no)"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(0).Parameters.Add("@family_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(0).Parameters.Add("@fami_pat_no", Global.System.Data.SqlDbType.Int)

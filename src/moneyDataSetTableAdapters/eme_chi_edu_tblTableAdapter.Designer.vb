@@ -2208,8 +2208,11 @@ Namespace moneyDataSetTableAdapters
                 "childcare_year, kind_school_mno, kind_ent_age, kind_school_val, ele_school_mno, ele_ent_age, ele_sch"& _ 
                 "ool_val, mid_school_mno, mid_ent_age, mid_school_val, high_school_mno, high_ent_age, high_school_val"& _ 
                 ", preuni_school_mno, preuni_ent_age, preuni_school_val, collenge_mno, study_mno, area_mno, univ_ent_"& _ 
-                "age, univ_school_val, emergency_pat_no, all_val, upall_val FROM eme_chi_edu_tbl WHERE (family_no = @"& _ 
-                "family_no) AND (fami_pat_no = @fami_pat_no) AND (emergency_pat_no = 1) AND (child_edu_no = 1)"
+                "age, univ_school_val, emergency_pat_no, all_val, upall_val, (SELECT age FROM fam_stru_tbl WHERE (fam"& _ 
+                "_stru_tbl.family_no = eme_chi_edu_tbl.family_no) AND (fam_stru_tbl.fami_pat_no = eme_chi_edu_tbl.fam"& _ 
+                "i_pat_no) AND (fam_stru_tbl.fam_name = eme_chi_edu_tbl.child_edu_fs_no)) AS age FROM eme_chi_edu_tbl"& _ 
+                " WHERE (family_no = @family_no) AND (fami_pat_no = @fami_pat_no) AND (emergency_pat_no = 1) AND (chi"& _ 
+                "ld_edu_no = 1)"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(0).Parameters.Add("@family_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(0).Parameters.Add("@fami_pat_no", Global.System.Data.SqlDbType.Int)
@@ -2517,8 +2520,11 @@ Namespace moneyDataSetTableAdapters
                 "sch_status_grade, childcare_year, kind_school_mno, kind_ent_age, kind_school_val, ele_school_mno, el"& _ 
                 "e_ent_age, ele_school_val, mid_school_mno, mid_ent_age, mid_school_val, high_school_mno, high_ent_ag"& _ 
                 "e, high_school_val, preuni_school_mno, preuni_ent_age, preuni_school_val, collenge_mno, study_mno, a"& _ 
-                "rea_mno, univ_ent_age, univ_school_val, all_val, upall_val FROM eme_chi_edu_tbl WHERE (family_no = @"& _ 
-                "family_no) AND (fami_pat_no = @fami_pat_no) AND (emergency_pat_no = 1) AND (child_edu_no = 2)"
+                "rea_mno, univ_ent_age, univ_school_val, all_val, upall_val, (SELECT age FROM fam_stru_tbl WHERE (fam"& _ 
+                "_stru_tbl.family_no = eme_chi_edu_tbl.family_no) AND (fam_stru_tbl.fami_pat_no = eme_chi_edu_tbl.fam"& _ 
+                "i_pat_no) AND (fam_stru_tbl.fam_name = eme_chi_edu_tbl.child_edu_fs_no)) AS age FROM eme_chi_edu_tbl"& _ 
+                " WHERE (family_no = @family_no) AND (fami_pat_no = @fami_pat_no) AND (emergency_pat_no = 1) AND (chi"& _ 
+                "ld_edu_no = 2)"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(0).Parameters.Add("@family_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(0).Parameters.Add("@fami_pat_no", Global.System.Data.SqlDbType.Int)
@@ -2826,8 +2832,11 @@ Namespace moneyDataSetTableAdapters
                 "sch_status_grade, childcare_year, kind_school_mno, kind_ent_age, kind_school_val, ele_school_mno, el"& _ 
                 "e_ent_age, ele_school_val, mid_school_mno, mid_ent_age, mid_school_val, high_school_mno, high_ent_ag"& _ 
                 "e, high_school_val, preuni_school_mno, preuni_ent_age, preuni_school_val, collenge_mno, study_mno, a"& _ 
-                "rea_mno, univ_ent_age, univ_school_val, all_val, upall_val FROM eme_chi_edu_tbl WHERE (family_no = @"& _ 
-                "family_no) AND (fami_pat_no = @fami_pat_no) AND (emergency_pat_no = 1) AND (child_edu_no = 3)"
+                "rea_mno, univ_ent_age, univ_school_val, all_val, upall_val, (SELECT age FROM fam_stru_tbl WHERE (fam"& _ 
+                "_stru_tbl.family_no = eme_chi_edu_tbl.family_no) AND (fam_stru_tbl.fami_pat_no = eme_chi_edu_tbl.fam"& _ 
+                "i_pat_no) AND (fam_stru_tbl.fam_name = eme_chi_edu_tbl.child_edu_fs_no)) AS age FROM eme_chi_edu_tbl"& _ 
+                " WHERE (family_no = @family_no) AND (fami_pat_no = @fami_pat_no) AND (emergency_pat_no = 1) AND (chi"& _ 
+                "ld_edu_no = 3)"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(0).Parameters.Add("@family_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(0).Parameters.Add("@fami_pat_no", Global.System.Data.SqlDbType.Int)
@@ -3135,8 +3144,11 @@ Namespace moneyDataSetTableAdapters
                 "sch_status_grade, childcare_year, kind_school_mno, kind_ent_age, kind_school_val, ele_school_mno, el"& _ 
                 "e_ent_age, ele_school_val, mid_school_mno, mid_ent_age, mid_school_val, high_school_mno, high_ent_ag"& _ 
                 "e, high_school_val, preuni_school_mno, preuni_ent_age, preuni_school_val, collenge_mno, study_mno, a"& _ 
-                "rea_mno, univ_ent_age, univ_school_val, all_val, upall_val FROM eme_chi_edu_tbl WHERE (family_no = @"& _ 
-                "family_no) AND (fami_pat_no = @fami_pat_no) AND (emergency_pat_no = 1) AND (child_edu_no = 4)"
+                "rea_mno, univ_ent_age, univ_school_val, all_val, upall_val, (SELECT age FROM fam_stru_tbl WHERE (fam"& _ 
+                "_stru_tbl.family_no = eme_chi_edu_tbl.family_no) AND (fam_stru_tbl.fami_pat_no = eme_chi_edu_tbl.fam"& _ 
+                "i_pat_no) AND (fam_stru_tbl.fam_name = eme_chi_edu_tbl.child_edu_fs_no)) AS age FROM eme_chi_edu_tbl"& _ 
+                " WHERE (family_no = @family_no) AND (fami_pat_no = @fami_pat_no) AND (emergency_pat_no = 1) AND (chi"& _ 
+                "ld_edu_no = 4)"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(0).Parameters.Add("@family_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(0).Parameters.Add("@fami_pat_no", Global.System.Data.SqlDbType.Int)
@@ -3444,8 +3456,11 @@ Namespace moneyDataSetTableAdapters
                 "sch_status_grade, childcare_year, kind_school_mno, kind_ent_age, kind_school_val, ele_school_mno, el"& _ 
                 "e_ent_age, ele_school_val, mid_school_mno, mid_ent_age, mid_school_val, high_school_mno, high_ent_ag"& _ 
                 "e, high_school_val, preuni_school_mno, preuni_ent_age, preuni_school_val, collenge_mno, study_mno, a"& _ 
-                "rea_mno, univ_ent_age, univ_school_val, all_val, upall_val FROM eme_chi_edu_tbl WHERE (family_no = @"& _ 
-                "family_no) AND (fami_pat_no = @fami_pat_no) AND (emergency_pat_no = 1) AND (child_edu_no = 5)"
+                "rea_mno, univ_ent_age, univ_school_val, all_val, upall_val, (SELECT age FROM fam_stru_tbl WHERE (fam"& _ 
+                "_stru_tbl.family_no = eme_chi_edu_tbl.family_no) AND (fam_stru_tbl.fami_pat_no = eme_chi_edu_tbl.fam"& _ 
+                "i_pat_no) AND (fam_stru_tbl.fam_name = eme_chi_edu_tbl.child_edu_fs_no)) AS age FROM eme_chi_edu_tbl"& _ 
+                " WHERE (family_no = @family_no) AND (fami_pat_no = @fami_pat_no) AND (emergency_pat_no = 1) AND (chi"& _ 
+                "ld_edu_no = 5)"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(0).Parameters.Add("@family_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(0).Parameters.Add("@fami_pat_no", Global.System.Data.SqlDbType.Int)
@@ -3753,8 +3768,11 @@ Namespace moneyDataSetTableAdapters
                 "sch_status_grade, childcare_year, kind_school_mno, kind_ent_age, kind_school_val, ele_school_mno, el"& _ 
                 "e_ent_age, ele_school_val, mid_school_mno, mid_ent_age, mid_school_val, high_school_mno, high_ent_ag"& _ 
                 "e, high_school_val, preuni_school_mno, preuni_ent_age, preuni_school_val, collenge_mno, study_mno, a"& _ 
-                "rea_mno, univ_ent_age, univ_school_val, all_val, upall_val FROM eme_chi_edu_tbl WHERE (family_no = @"& _ 
-                "family_no) AND (fami_pat_no = @fami_pat_no) AND (emergency_pat_no = 1) AND (child_edu_no = 6)"
+                "rea_mno, univ_ent_age, univ_school_val, all_val, upall_val, (SELECT age FROM fam_stru_tbl WHERE (fam"& _ 
+                "_stru_tbl.family_no = eme_chi_edu_tbl.family_no) AND (fam_stru_tbl.fami_pat_no = eme_chi_edu_tbl.fam"& _ 
+                "i_pat_no) AND (fam_stru_tbl.fam_name = eme_chi_edu_tbl.child_edu_fs_no)) AS age FROM eme_chi_edu_tbl"& _ 
+                " WHERE (family_no = @family_no) AND (fami_pat_no = @fami_pat_no) AND (emergency_pat_no = 1) AND (chi"& _ 
+                "ld_edu_no = 6)"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(0).Parameters.Add("@family_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(0).Parameters.Add("@fami_pat_no", Global.System.Data.SqlDbType.Int)
@@ -4062,8 +4080,11 @@ Namespace moneyDataSetTableAdapters
                 "sch_status_grade, childcare_year, kind_school_mno, kind_ent_age, kind_school_val, ele_school_mno, el"& _ 
                 "e_ent_age, ele_school_val, mid_school_mno, mid_ent_age, mid_school_val, high_school_mno, high_ent_ag"& _ 
                 "e, high_school_val, preuni_school_mno, preuni_ent_age, preuni_school_val, collenge_mno, study_mno, a"& _ 
-                "rea_mno, univ_ent_age, univ_school_val, all_val, upall_val FROM eme_chi_edu_tbl WHERE (family_no = @"& _ 
-                "family_no) AND (fami_pat_no = @fami_pat_no) AND (emergency_pat_no = 1) AND (child_edu_no = 7)"
+                "rea_mno, univ_ent_age, univ_school_val, all_val, upall_val, (SELECT age FROM fam_stru_tbl WHERE (fam"& _ 
+                "_stru_tbl.family_no = eme_chi_edu_tbl.family_no) AND (fam_stru_tbl.fami_pat_no = eme_chi_edu_tbl.fam"& _ 
+                "i_pat_no) AND (fam_stru_tbl.fam_name = eme_chi_edu_tbl.child_edu_fs_no)) AS age FROM eme_chi_edu_tbl"& _ 
+                " WHERE (family_no = @family_no) AND (fami_pat_no = @fami_pat_no) AND (emergency_pat_no = 1) AND (chi"& _ 
+                "ld_edu_no = 7)"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(0).Parameters.Add("@family_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(0).Parameters.Add("@fami_pat_no", Global.System.Data.SqlDbType.Int)
@@ -4371,8 +4392,11 @@ Namespace moneyDataSetTableAdapters
                 "sch_status_grade, childcare_year, kind_school_mno, kind_ent_age, kind_school_val, ele_school_mno, el"& _ 
                 "e_ent_age, ele_school_val, mid_school_mno, mid_ent_age, mid_school_val, high_school_mno, high_ent_ag"& _ 
                 "e, high_school_val, preuni_school_mno, preuni_ent_age, preuni_school_val, collenge_mno, study_mno, a"& _ 
-                "rea_mno, univ_ent_age, univ_school_val, all_val, upall_val FROM eme_chi_edu_tbl WHERE (family_no = @"& _ 
-                "family_no) AND (fami_pat_no = @fami_pat_no) AND (emergency_pat_no = 1) AND (child_edu_no = 8)"
+                "rea_mno, univ_ent_age, univ_school_val, all_val, upall_val, (SELECT age FROM fam_stru_tbl WHERE (fam"& _ 
+                "_stru_tbl.family_no = eme_chi_edu_tbl.family_no) AND (fam_stru_tbl.fami_pat_no = eme_chi_edu_tbl.fam"& _ 
+                "i_pat_no) AND (fam_stru_tbl.fam_name = eme_chi_edu_tbl.child_edu_fs_no)) AS age FROM eme_chi_edu_tbl"& _ 
+                " WHERE (family_no = @family_no) AND (fami_pat_no = @fami_pat_no) AND (emergency_pat_no = 1) AND (chi"& _ 
+                "ld_edu_no = 8)"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(0).Parameters.Add("@family_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(0).Parameters.Add("@fami_pat_no", Global.System.Data.SqlDbType.Int)
@@ -4680,8 +4704,11 @@ Namespace moneyDataSetTableAdapters
                 "sch_status_grade, childcare_year, kind_school_mno, kind_ent_age, kind_school_val, ele_school_mno, el"& _ 
                 "e_ent_age, ele_school_val, mid_school_mno, mid_ent_age, mid_school_val, high_school_mno, high_ent_ag"& _ 
                 "e, high_school_val, preuni_school_mno, preuni_ent_age, preuni_school_val, collenge_mno, study_mno, a"& _ 
-                "rea_mno, univ_ent_age, univ_school_val, all_val, upall_val FROM eme_chi_edu_tbl WHERE (family_no = @"& _ 
-                "family_no) AND (fami_pat_no = @fami_pat_no) AND (emergency_pat_no = 2) AND (child_edu_no = 1)"
+                "rea_mno, univ_ent_age, univ_school_val, all_val, upall_val, (SELECT age FROM fam_stru_tbl WHERE (fam"& _ 
+                "_stru_tbl.family_no = eme_chi_edu_tbl.family_no) AND (fam_stru_tbl.fami_pat_no = eme_chi_edu_tbl.fam"& _ 
+                "i_pat_no) AND (fam_stru_tbl.fam_name = eme_chi_edu_tbl.child_edu_fs_no)) AS age FROM eme_chi_edu_tbl"& _ 
+                " WHERE (family_no = @family_no) AND (fami_pat_no = @fami_pat_no) AND (emergency_pat_no = 2) AND (chi"& _ 
+                "ld_edu_no = 1)"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(0).Parameters.Add("@family_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(0).Parameters.Add("@fami_pat_no", Global.System.Data.SqlDbType.Int)
@@ -4989,8 +5016,11 @@ Namespace moneyDataSetTableAdapters
                 "sch_status_grade, childcare_year, kind_school_mno, kind_ent_age, kind_school_val, ele_school_mno, el"& _ 
                 "e_ent_age, ele_school_val, mid_school_mno, mid_ent_age, mid_school_val, high_school_mno, high_ent_ag"& _ 
                 "e, high_school_val, preuni_school_mno, preuni_ent_age, preuni_school_val, collenge_mno, study_mno, a"& _ 
-                "rea_mno, univ_ent_age, univ_school_val, all_val, upall_val FROM eme_chi_edu_tbl WHERE (family_no = @"& _ 
-                "family_no) AND (fami_pat_no = @fami_pat_no) AND (emergency_pat_no = 2) AND (child_edu_no = 2)"
+                "rea_mno, univ_ent_age, univ_school_val, all_val, upall_val, (SELECT age FROM fam_stru_tbl WHERE (fam"& _ 
+                "_stru_tbl.family_no = eme_chi_edu_tbl.family_no) AND (fam_stru_tbl.fami_pat_no = eme_chi_edu_tbl.fam"& _ 
+                "i_pat_no) AND (fam_stru_tbl.fam_name = eme_chi_edu_tbl.child_edu_fs_no)) AS age FROM eme_chi_edu_tbl"& _ 
+                " WHERE (family_no = @family_no) AND (fami_pat_no = @fami_pat_no) AND (emergency_pat_no = 2) AND (chi"& _ 
+                "ld_edu_no = 2)"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(0).Parameters.Add("@family_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(0).Parameters.Add("@fami_pat_no", Global.System.Data.SqlDbType.Int)
@@ -5298,8 +5328,11 @@ Namespace moneyDataSetTableAdapters
                 "sch_status_grade, childcare_year, kind_school_mno, kind_ent_age, kind_school_val, ele_school_mno, el"& _ 
                 "e_ent_age, ele_school_val, mid_school_mno, mid_ent_age, mid_school_val, high_school_mno, high_ent_ag"& _ 
                 "e, high_school_val, preuni_school_mno, preuni_ent_age, preuni_school_val, collenge_mno, study_mno, a"& _ 
-                "rea_mno, univ_ent_age, univ_school_val, all_val, upall_val FROM eme_chi_edu_tbl WHERE (family_no = @"& _ 
-                "family_no) AND (fami_pat_no = @fami_pat_no) AND (emergency_pat_no = 2) AND (child_edu_no = 3)"
+                "rea_mno, univ_ent_age, univ_school_val, all_val, upall_val, (SELECT age FROM fam_stru_tbl WHERE (fam"& _ 
+                "_stru_tbl.family_no = eme_chi_edu_tbl.family_no) AND (fam_stru_tbl.fami_pat_no = eme_chi_edu_tbl.fam"& _ 
+                "i_pat_no) AND (fam_stru_tbl.fam_name = eme_chi_edu_tbl.child_edu_fs_no)) AS age FROM eme_chi_edu_tbl"& _ 
+                " WHERE (family_no = @family_no) AND (fami_pat_no = @fami_pat_no) AND (emergency_pat_no = 2) AND (chi"& _ 
+                "ld_edu_no = 3)"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(0).Parameters.Add("@family_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(0).Parameters.Add("@fami_pat_no", Global.System.Data.SqlDbType.Int)
@@ -5607,8 +5640,11 @@ Namespace moneyDataSetTableAdapters
                 "sch_status_grade, childcare_year, kind_school_mno, kind_ent_age, kind_school_val, ele_school_mno, el"& _ 
                 "e_ent_age, ele_school_val, mid_school_mno, mid_ent_age, mid_school_val, high_school_mno, high_ent_ag"& _ 
                 "e, high_school_val, preuni_school_mno, preuni_ent_age, preuni_school_val, collenge_mno, study_mno, a"& _ 
-                "rea_mno, univ_ent_age, univ_school_val, all_val, upall_val FROM eme_chi_edu_tbl WHERE (family_no = @"& _ 
-                "family_no) AND (fami_pat_no = @fami_pat_no) AND (emergency_pat_no = 2) AND (child_edu_no = 4)"
+                "rea_mno, univ_ent_age, univ_school_val, all_val, upall_val, (SELECT age FROM fam_stru_tbl WHERE (fam"& _ 
+                "_stru_tbl.family_no = eme_chi_edu_tbl.family_no) AND (fam_stru_tbl.fami_pat_no = eme_chi_edu_tbl.fam"& _ 
+                "i_pat_no) AND (fam_stru_tbl.fam_name = eme_chi_edu_tbl.child_edu_fs_no)) AS age FROM eme_chi_edu_tbl"& _ 
+                " WHERE (family_no = @family_no) AND (fami_pat_no = @fami_pat_no) AND (emergency_pat_no = 2) AND (chi"& _ 
+                "ld_edu_no = 4)"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(0).Parameters.Add("@family_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(0).Parameters.Add("@fami_pat_no", Global.System.Data.SqlDbType.Int)
@@ -5916,8 +5952,11 @@ Namespace moneyDataSetTableAdapters
                 "sch_status_grade, childcare_year, kind_school_mno, kind_ent_age, kind_school_val, ele_school_mno, el"& _ 
                 "e_ent_age, ele_school_val, mid_school_mno, mid_ent_age, mid_school_val, high_school_mno, high_ent_ag"& _ 
                 "e, high_school_val, preuni_school_mno, preuni_ent_age, preuni_school_val, collenge_mno, study_mno, a"& _ 
-                "rea_mno, univ_ent_age, univ_school_val, all_val, upall_val FROM eme_chi_edu_tbl WHERE (family_no = @"& _ 
-                "family_no) AND (fami_pat_no = @fami_pat_no) AND (emergency_pat_no = 2) AND (child_edu_no = 5)"
+                "rea_mno, univ_ent_age, univ_school_val, all_val, upall_val, (SELECT age FROM fam_stru_tbl WHERE (fam"& _ 
+                "_stru_tbl.family_no = eme_chi_edu_tbl.family_no) AND (fam_stru_tbl.fami_pat_no = eme_chi_edu_tbl.fam"& _ 
+                "i_pat_no) AND (fam_stru_tbl.fam_name = eme_chi_edu_tbl.child_edu_fs_no)) AS age FROM eme_chi_edu_tbl"& _ 
+                " WHERE (family_no = @family_no) AND (fami_pat_no = @fami_pat_no) AND (emergency_pat_no = 2) AND (chi"& _ 
+                "ld_edu_no = 5)"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(0).Parameters.Add("@family_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(0).Parameters.Add("@fami_pat_no", Global.System.Data.SqlDbType.Int)
@@ -6225,8 +6264,11 @@ Namespace moneyDataSetTableAdapters
                 "sch_status_grade, childcare_year, kind_school_mno, kind_ent_age, kind_school_val, ele_school_mno, el"& _ 
                 "e_ent_age, ele_school_val, mid_school_mno, mid_ent_age, mid_school_val, high_school_mno, high_ent_ag"& _ 
                 "e, high_school_val, preuni_school_mno, preuni_ent_age, preuni_school_val, collenge_mno, study_mno, a"& _ 
-                "rea_mno, univ_ent_age, univ_school_val, all_val, upall_val FROM eme_chi_edu_tbl WHERE (family_no = @"& _ 
-                "family_no) AND (fami_pat_no = @fami_pat_no) AND (emergency_pat_no = 2) AND (child_edu_no = 6)"
+                "rea_mno, univ_ent_age, univ_school_val, all_val, upall_val, (SELECT age FROM fam_stru_tbl WHERE (fam"& _ 
+                "_stru_tbl.family_no = eme_chi_edu_tbl.family_no) AND (fam_stru_tbl.fami_pat_no = eme_chi_edu_tbl.fam"& _ 
+                "i_pat_no) AND (fam_stru_tbl.fam_name = eme_chi_edu_tbl.child_edu_fs_no)) AS age FROM eme_chi_edu_tbl"& _ 
+                " WHERE (family_no = @family_no) AND (fami_pat_no = @fami_pat_no) AND (emergency_pat_no = 2) AND (chi"& _ 
+                "ld_edu_no = 6)"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(0).Parameters.Add("@family_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(0).Parameters.Add("@fami_pat_no", Global.System.Data.SqlDbType.Int)
@@ -6534,8 +6576,11 @@ Namespace moneyDataSetTableAdapters
                 "sch_status_grade, childcare_year, kind_school_mno, kind_ent_age, kind_school_val, ele_school_mno, el"& _ 
                 "e_ent_age, ele_school_val, mid_school_mno, mid_ent_age, mid_school_val, high_school_mno, high_ent_ag"& _ 
                 "e, high_school_val, preuni_school_mno, preuni_ent_age, preuni_school_val, collenge_mno, study_mno, a"& _ 
-                "rea_mno, univ_ent_age, univ_school_val, all_val, upall_val FROM eme_chi_edu_tbl WHERE (family_no = @"& _ 
-                "family_no) AND (fami_pat_no = @fami_pat_no) AND (emergency_pat_no = 2) AND (child_edu_no = 7)"
+                "rea_mno, univ_ent_age, univ_school_val, all_val, upall_val, (SELECT age FROM fam_stru_tbl WHERE (fam"& _ 
+                "_stru_tbl.family_no = eme_chi_edu_tbl.family_no) AND (fam_stru_tbl.fami_pat_no = eme_chi_edu_tbl.fam"& _ 
+                "i_pat_no) AND (fam_stru_tbl.fam_name = eme_chi_edu_tbl.child_edu_fs_no)) AS age FROM eme_chi_edu_tbl"& _ 
+                " WHERE (family_no = @family_no) AND (fami_pat_no = @fami_pat_no) AND (emergency_pat_no = 2) AND (chi"& _ 
+                "ld_edu_no = 7)"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(0).Parameters.Add("@family_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(0).Parameters.Add("@fami_pat_no", Global.System.Data.SqlDbType.Int)
@@ -6843,8 +6888,11 @@ Namespace moneyDataSetTableAdapters
                 "sch_status_grade, childcare_year, kind_school_mno, kind_ent_age, kind_school_val, ele_school_mno, el"& _ 
                 "e_ent_age, ele_school_val, mid_school_mno, mid_ent_age, mid_school_val, high_school_mno, high_ent_ag"& _ 
                 "e, high_school_val, preuni_school_mno, preuni_ent_age, preuni_school_val, collenge_mno, study_mno, a"& _ 
-                "rea_mno, univ_ent_age, univ_school_val, all_val, upall_val FROM eme_chi_edu_tbl WHERE (family_no = @"& _ 
-                "family_no) AND (fami_pat_no = @fami_pat_no) AND (emergency_pat_no = 2) AND (child_edu_no = 8)"
+                "rea_mno, univ_ent_age, univ_school_val, all_val, upall_val, (SELECT age FROM fam_stru_tbl WHERE (fam"& _ 
+                "_stru_tbl.family_no = eme_chi_edu_tbl.family_no) AND (fam_stru_tbl.fami_pat_no = eme_chi_edu_tbl.fam"& _ 
+                "i_pat_no) AND (fam_stru_tbl.fam_name = eme_chi_edu_tbl.child_edu_fs_no)) AS age FROM eme_chi_edu_tbl"& _ 
+                " WHERE (family_no = @family_no) AND (fami_pat_no = @fami_pat_no) AND (emergency_pat_no = 2) AND (chi"& _ 
+                "ld_edu_no = 8)"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(0).Parameters.Add("@family_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(0).Parameters.Add("@fami_pat_no", Global.System.Data.SqlDbType.Int)
@@ -7152,8 +7200,11 @@ Namespace moneyDataSetTableAdapters
                 "childcare_year, kind_school_mno, kind_ent_age, kind_school_val, ele_school_mno, ele_ent_age, ele_sch"& _ 
                 "ool_val, mid_school_mno, mid_ent_age, mid_school_val, high_school_mno, high_ent_age, high_school_val"& _ 
                 ", preuni_school_mno, preuni_ent_age, preuni_school_val, collenge_mno, study_mno, area_mno, univ_ent_"& _ 
-                "age, univ_school_val, emergency_pat_no, all_val, upall_val FROM eme_chi_edu_tbl WHERE (family_no = @"& _ 
-                "family_no) AND (fami_pat_no = @fami_pat_no) AND (emergency_pat_no = 3) AND (child_edu_no = 1)"
+                "age, univ_school_val, emergency_pat_no, all_val, upall_val, (SELECT age FROM fam_stru_tbl WHERE (fam"& _ 
+                "_stru_tbl.family_no = eme_chi_edu_tbl.family_no) AND (fam_stru_tbl.fami_pat_no = eme_chi_edu_tbl.fam"& _ 
+                "i_pat_no) AND (fam_stru_tbl.fam_name = eme_chi_edu_tbl.child_edu_fs_no)) AS age FROM eme_chi_edu_tbl"& _ 
+                " WHERE (family_no = @family_no) AND (fami_pat_no = @fami_pat_no) AND (emergency_pat_no = 3) AND (chi"& _ 
+                "ld_edu_no = 1)"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(0).Parameters.Add("@family_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(0).Parameters.Add("@fami_pat_no", Global.System.Data.SqlDbType.Int)
@@ -7461,8 +7512,11 @@ Namespace moneyDataSetTableAdapters
                 "childcare_year, kind_school_mno, kind_ent_age, kind_school_val, ele_school_mno, ele_ent_age, ele_sch"& _ 
                 "ool_val, mid_school_mno, mid_ent_age, mid_school_val, high_school_mno, high_ent_age, high_school_val"& _ 
                 ", preuni_school_mno, preuni_ent_age, preuni_school_val, collenge_mno, study_mno, area_mno, univ_ent_"& _ 
-                "age, univ_school_val, emergency_pat_no, all_val, upall_val FROM eme_chi_edu_tbl WHERE (family_no = @"& _ 
-                "family_no) AND (fami_pat_no = @fami_pat_no) AND (emergency_pat_no = 3) AND (child_edu_no = 2)"
+                "age, univ_school_val, emergency_pat_no, all_val, upall_val, (SELECT age FROM fam_stru_tbl WHERE (fam"& _ 
+                "_stru_tbl.family_no = eme_chi_edu_tbl.family_no) AND (fam_stru_tbl.fami_pat_no = eme_chi_edu_tbl.fam"& _ 
+                "i_pat_no) AND (fam_stru_tbl.fam_name = eme_chi_edu_tbl.child_edu_fs_no)) AS age FROM eme_chi_edu_tbl"& _ 
+                " WHERE (family_no = @family_no) AND (fami_pat_no = @fami_pat_no) AND (emergency_pat_no = 3) AND (chi"& _ 
+                "ld_edu_no = 2)"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(0).Parameters.Add("@family_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(0).Parameters.Add("@fami_pat_no", Global.System.Data.SqlDbType.Int)
@@ -7770,8 +7824,11 @@ Namespace moneyDataSetTableAdapters
                 "childcare_year, kind_school_mno, kind_ent_age, kind_school_val, ele_school_mno, ele_ent_age, ele_sch"& _ 
                 "ool_val, mid_school_mno, mid_ent_age, mid_school_val, high_school_mno, high_ent_age, high_school_val"& _ 
                 ", preuni_school_mno, preuni_ent_age, preuni_school_val, collenge_mno, study_mno, area_mno, univ_ent_"& _ 
-                "age, univ_school_val, emergency_pat_no, all_val, upall_val FROM eme_chi_edu_tbl WHERE (family_no = @"& _ 
-                "family_no) AND (fami_pat_no = @fami_pat_no) AND (emergency_pat_no = 3) AND (child_edu_no = 3)"
+                "age, univ_school_val, emergency_pat_no, all_val, upall_val, (SELECT age FROM fam_stru_tbl WHERE (fam"& _ 
+                "_stru_tbl.family_no = eme_chi_edu_tbl.family_no) AND (fam_stru_tbl.fami_pat_no = eme_chi_edu_tbl.fam"& _ 
+                "i_pat_no) AND (fam_stru_tbl.fam_name = eme_chi_edu_tbl.child_edu_fs_no)) AS age FROM eme_chi_edu_tbl"& _ 
+                " WHERE (family_no = @family_no) AND (fami_pat_no = @fami_pat_no) AND (emergency_pat_no = 3) AND (chi"& _ 
+                "ld_edu_no = 3)"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(0).Parameters.Add("@family_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(0).Parameters.Add("@fami_pat_no", Global.System.Data.SqlDbType.Int)
@@ -8079,8 +8136,11 @@ Namespace moneyDataSetTableAdapters
                 "childcare_year, kind_school_mno, kind_ent_age, kind_school_val, ele_school_mno, ele_ent_age, ele_sch"& _ 
                 "ool_val, mid_school_mno, mid_ent_age, mid_school_val, high_school_mno, high_ent_age, high_school_val"& _ 
                 ", preuni_school_mno, preuni_ent_age, preuni_school_val, collenge_mno, study_mno, area_mno, univ_ent_"& _ 
-                "age, univ_school_val, emergency_pat_no, all_val, upall_val FROM eme_chi_edu_tbl WHERE (family_no = @"& _ 
-                "family_no) AND (fami_pat_no = @fami_pat_no) AND (emergency_pat_no = 3) AND (child_edu_no = 4)"
+                "age, univ_school_val, emergency_pat_no, all_val, upall_val, (SELECT age FROM fam_stru_tbl WHERE (fam"& _ 
+                "_stru_tbl.family_no = eme_chi_edu_tbl.family_no) AND (fam_stru_tbl.fami_pat_no = eme_chi_edu_tbl.fam"& _ 
+                "i_pat_no) AND (fam_stru_tbl.fam_name = eme_chi_edu_tbl.child_edu_fs_no)) AS age FROM eme_chi_edu_tbl"& _ 
+                " WHERE (family_no = @family_no) AND (fami_pat_no = @fami_pat_no) AND (emergency_pat_no = 3) AND (chi"& _ 
+                "ld_edu_no = 4)"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(0).Parameters.Add("@family_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(0).Parameters.Add("@fami_pat_no", Global.System.Data.SqlDbType.Int)
@@ -8388,8 +8448,11 @@ Namespace moneyDataSetTableAdapters
                 "childcare_year, kind_school_mno, kind_ent_age, kind_school_val, ele_school_mno, ele_ent_age, ele_sch"& _ 
                 "ool_val, mid_school_mno, mid_ent_age, mid_school_val, high_school_mno, high_ent_age, high_school_val"& _ 
                 ", preuni_school_mno, preuni_ent_age, preuni_school_val, collenge_mno, study_mno, area_mno, univ_ent_"& _ 
-                "age, univ_school_val, emergency_pat_no, all_val, upall_val FROM eme_chi_edu_tbl WHERE (family_no = @"& _ 
-                "family_no) AND (fami_pat_no = @fami_pat_no) AND (emergency_pat_no = 3) AND (child_edu_no = 5)"
+                "age, univ_school_val, emergency_pat_no, all_val, upall_val, (SELECT age FROM fam_stru_tbl WHERE (fam"& _ 
+                "_stru_tbl.family_no = eme_chi_edu_tbl.family_no) AND (fam_stru_tbl.fami_pat_no = eme_chi_edu_tbl.fam"& _ 
+                "i_pat_no) AND (fam_stru_tbl.fam_name = eme_chi_edu_tbl.child_edu_fs_no)) AS age FROM eme_chi_edu_tbl"& _ 
+                " WHERE (family_no = @family_no) AND (fami_pat_no = @fami_pat_no) AND (emergency_pat_no = 3) AND (chi"& _ 
+                "ld_edu_no = 5)"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(0).Parameters.Add("@family_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(0).Parameters.Add("@fami_pat_no", Global.System.Data.SqlDbType.Int)
@@ -8697,8 +8760,11 @@ Namespace moneyDataSetTableAdapters
                 "childcare_year, kind_school_mno, kind_ent_age, kind_school_val, ele_school_mno, ele_ent_age, ele_sch"& _ 
                 "ool_val, mid_school_mno, mid_ent_age, mid_school_val, high_school_mno, high_ent_age, high_school_val"& _ 
                 ", preuni_school_mno, preuni_ent_age, preuni_school_val, collenge_mno, study_mno, area_mno, univ_ent_"& _ 
-                "age, univ_school_val, emergency_pat_no, all_val, upall_val FROM eme_chi_edu_tbl WHERE (family_no = @"& _ 
-                "family_no) AND (fami_pat_no = @fami_pat_no) AND (emergency_pat_no = 3) AND (child_edu_no = 6)"
+                "age, univ_school_val, emergency_pat_no, all_val, upall_val, (SELECT age FROM fam_stru_tbl WHERE (fam"& _ 
+                "_stru_tbl.family_no = eme_chi_edu_tbl.family_no) AND (fam_stru_tbl.fami_pat_no = eme_chi_edu_tbl.fam"& _ 
+                "i_pat_no) AND (fam_stru_tbl.fam_name = eme_chi_edu_tbl.child_edu_fs_no)) AS age FROM eme_chi_edu_tbl"& _ 
+                " WHERE (family_no = @family_no) AND (fami_pat_no = @fami_pat_no) AND (emergency_pat_no = 3) AND (chi"& _ 
+                "ld_edu_no = 6)"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(0).Parameters.Add("@family_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(0).Parameters.Add("@fami_pat_no", Global.System.Data.SqlDbType.Int)
@@ -9006,8 +9072,11 @@ Namespace moneyDataSetTableAdapters
                 "childcare_year, kind_school_mno, kind_ent_age, kind_school_val, ele_school_mno, ele_ent_age, ele_sch"& _ 
                 "ool_val, mid_school_mno, mid_ent_age, mid_school_val, high_school_mno, high_ent_age, high_school_val"& _ 
                 ", preuni_school_mno, preuni_ent_age, preuni_school_val, collenge_mno, study_mno, area_mno, univ_ent_"& _ 
-                "age, univ_school_val, emergency_pat_no, all_val, upall_val FROM eme_chi_edu_tbl WHERE (family_no = @"& _ 
-                "family_no) AND (fami_pat_no = @fami_pat_no) AND (emergency_pat_no = 3) AND (child_edu_no = 7)"
+                "age, univ_school_val, emergency_pat_no, all_val, upall_val, (SELECT age FROM fam_stru_tbl WHERE (fam"& _ 
+                "_stru_tbl.family_no = eme_chi_edu_tbl.family_no) AND (fam_stru_tbl.fami_pat_no = eme_chi_edu_tbl.fam"& _ 
+                "i_pat_no) AND (fam_stru_tbl.fam_name = eme_chi_edu_tbl.child_edu_fs_no)) AS age FROM eme_chi_edu_tbl"& _ 
+                " WHERE (family_no = @family_no) AND (fami_pat_no = @fami_pat_no) AND (emergency_pat_no = 3) AND (chi"& _ 
+                "ld_edu_no = 7)"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(0).Parameters.Add("@family_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(0).Parameters.Add("@fami_pat_no", Global.System.Data.SqlDbType.Int)
@@ -9315,8 +9384,11 @@ Namespace moneyDataSetTableAdapters
                 "childcare_year, kind_school_mno, kind_ent_age, kind_school_val, ele_school_mno, ele_ent_age, ele_sch"& _ 
                 "ool_val, mid_school_mno, mid_ent_age, mid_school_val, high_school_mno, high_ent_age, high_school_val"& _ 
                 ", preuni_school_mno, preuni_ent_age, preuni_school_val, collenge_mno, study_mno, area_mno, univ_ent_"& _ 
-                "age, univ_school_val, emergency_pat_no, all_val, upall_val FROM eme_chi_edu_tbl WHERE (family_no = @"& _ 
-                "family_no) AND (fami_pat_no = @fami_pat_no) AND (emergency_pat_no = 3) AND (child_edu_no = 8)"
+                "age, univ_school_val, emergency_pat_no, all_val, upall_val, (SELECT age FROM fam_stru_tbl WHERE (fam"& _ 
+                "_stru_tbl.family_no = eme_chi_edu_tbl.family_no) AND (fam_stru_tbl.fami_pat_no = eme_chi_edu_tbl.fam"& _ 
+                "i_pat_no) AND (fam_stru_tbl.fam_name = eme_chi_edu_tbl.child_edu_fs_no)) AS age FROM eme_chi_edu_tbl"& _ 
+                " WHERE (family_no = @family_no) AND (fami_pat_no = @fami_pat_no) AND (emergency_pat_no = 3) AND (chi"& _ 
+                "ld_edu_no = 8)"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(0).Parameters.Add("@family_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(0).Parameters.Add("@fami_pat_no", Global.System.Data.SqlDbType.Int)
@@ -9624,8 +9696,11 @@ Namespace moneyDataSetTableAdapters
                 "childcare_year, kind_school_mno, kind_ent_age, kind_school_val, ele_school_mno, ele_ent_age, ele_sch"& _ 
                 "ool_val, mid_school_mno, mid_ent_age, mid_school_val, high_school_mno, high_ent_age, high_school_val"& _ 
                 ", preuni_school_mno, preuni_ent_age, preuni_school_val, collenge_mno, study_mno, area_mno, univ_ent_"& _ 
-                "age, univ_school_val, emergency_pat_no, all_val, upall_val FROM eme_chi_edu_tbl WHERE (family_no = @"& _ 
-                "family_no) AND (fami_pat_no = @fami_pat_no) AND (emergency_pat_no = 4) AND (child_edu_no = 1)"
+                "age, univ_school_val, emergency_pat_no, all_val, upall_val, (SELECT age FROM fam_stru_tbl WHERE (fam"& _ 
+                "_stru_tbl.family_no = eme_chi_edu_tbl.family_no) AND (fam_stru_tbl.fami_pat_no = eme_chi_edu_tbl.fam"& _ 
+                "i_pat_no) AND (fam_stru_tbl.fam_name = eme_chi_edu_tbl.child_edu_fs_no)) AS age FROM eme_chi_edu_tbl"& _ 
+                " WHERE (family_no = @family_no) AND (fami_pat_no = @fami_pat_no) AND (emergency_pat_no = 4) AND (chi"& _ 
+                "ld_edu_no = 1)"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(0).Parameters.Add("@family_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(0).Parameters.Add("@fami_pat_no", Global.System.Data.SqlDbType.Int)
@@ -9933,8 +10008,11 @@ Namespace moneyDataSetTableAdapters
                 "childcare_year, kind_school_mno, kind_ent_age, kind_school_val, ele_school_mno, ele_ent_age, ele_sch"& _ 
                 "ool_val, mid_school_mno, mid_ent_age, mid_school_val, high_school_mno, high_ent_age, high_school_val"& _ 
                 ", preuni_school_mno, preuni_ent_age, preuni_school_val, collenge_mno, study_mno, area_mno, univ_ent_"& _ 
-                "age, univ_school_val, emergency_pat_no, all_val, upall_val FROM eme_chi_edu_tbl WHERE (family_no = @"& _ 
-                "family_no) AND (fami_pat_no = @fami_pat_no) AND (emergency_pat_no = 4) AND (child_edu_no = 2)"
+                "age, univ_school_val, emergency_pat_no, all_val, upall_val, (SELECT age FROM fam_stru_tbl WHERE (fam"& _ 
+                "_stru_tbl.family_no = eme_chi_edu_tbl.family_no) AND (fam_stru_tbl.fami_pat_no = eme_chi_edu_tbl.fam"& _ 
+                "i_pat_no) AND (fam_stru_tbl.fam_name = eme_chi_edu_tbl.child_edu_fs_no)) AS age FROM eme_chi_edu_tbl"& _ 
+                " WHERE (family_no = @family_no) AND (fami_pat_no = @fami_pat_no) AND (emergency_pat_no = 4) AND (chi"& _ 
+                "ld_edu_no = 2)"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(0).Parameters.Add("@family_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(0).Parameters.Add("@fami_pat_no", Global.System.Data.SqlDbType.Int)
@@ -10242,8 +10320,11 @@ Namespace moneyDataSetTableAdapters
                 "childcare_year, kind_school_mno, kind_ent_age, kind_school_val, ele_school_mno, ele_ent_age, ele_sch"& _ 
                 "ool_val, mid_school_mno, mid_ent_age, mid_school_val, high_school_mno, high_ent_age, high_school_val"& _ 
                 ", preuni_school_mno, preuni_ent_age, preuni_school_val, collenge_mno, study_mno, area_mno, univ_ent_"& _ 
-                "age, univ_school_val, emergency_pat_no, all_val, upall_val FROM eme_chi_edu_tbl WHERE (family_no = @"& _ 
-                "family_no) AND (fami_pat_no = @fami_pat_no) AND (emergency_pat_no = 4) AND (child_edu_no = 3)"
+                "age, univ_school_val, emergency_pat_no, all_val, upall_val, (SELECT age FROM fam_stru_tbl WHERE (fam"& _ 
+                "_stru_tbl.family_no = eme_chi_edu_tbl.family_no) AND (fam_stru_tbl.fami_pat_no = eme_chi_edu_tbl.fam"& _ 
+                "i_pat_no) AND (fam_stru_tbl.fam_name = eme_chi_edu_tbl.child_edu_fs_no)) AS age FROM eme_chi_edu_tbl"& _ 
+                " WHERE (family_no = @family_no) AND (fami_pat_no = @fami_pat_no) AND (emergency_pat_no = 4) AND (chi"& _ 
+                "ld_edu_no = 3)"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(0).Parameters.Add("@family_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(0).Parameters.Add("@fami_pat_no", Global.System.Data.SqlDbType.Int)
@@ -10551,8 +10632,11 @@ Namespace moneyDataSetTableAdapters
                 "childcare_year, kind_school_mno, kind_ent_age, kind_school_val, ele_school_mno, ele_ent_age, ele_sch"& _ 
                 "ool_val, mid_school_mno, mid_ent_age, mid_school_val, high_school_mno, high_ent_age, high_school_val"& _ 
                 ", preuni_school_mno, preuni_ent_age, preuni_school_val, collenge_mno, study_mno, area_mno, univ_ent_"& _ 
-                "age, univ_school_val, emergency_pat_no, all_val, upall_val FROM eme_chi_edu_tbl WHERE (family_no = @"& _ 
-                "family_no) AND (fami_pat_no = @fami_pat_no) AND (emergency_pat_no = 4) AND (child_edu_no = 4)"
+                "age, univ_school_val, emergency_pat_no, all_val, upall_val, (SELECT age FROM fam_stru_tbl WHERE (fam"& _ 
+                "_stru_tbl.family_no = eme_chi_edu_tbl.family_no) AND (fam_stru_tbl.fami_pat_no = eme_chi_edu_tbl.fam"& _ 
+                "i_pat_no) AND (fam_stru_tbl.fam_name = eme_chi_edu_tbl.child_edu_fs_no)) AS age FROM eme_chi_edu_tbl"& _ 
+                " WHERE (family_no = @family_no) AND (fami_pat_no = @fami_pat_no) AND (emergency_pat_no = 4) AND (chi"& _ 
+                "ld_edu_no = 4)"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(0).Parameters.Add("@family_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(0).Parameters.Add("@fami_pat_no", Global.System.Data.SqlDbType.Int)
@@ -10860,8 +10944,11 @@ Namespace moneyDataSetTableAdapters
                 "childcare_year, kind_school_mno, kind_ent_age, kind_school_val, ele_school_mno, ele_ent_age, ele_sch"& _ 
                 "ool_val, mid_school_mno, mid_ent_age, mid_school_val, high_school_mno, high_ent_age, high_school_val"& _ 
                 ", preuni_school_mno, preuni_ent_age, preuni_school_val, collenge_mno, study_mno, area_mno, univ_ent_"& _ 
-                "age, univ_school_val, emergency_pat_no, all_val, upall_val FROM eme_chi_edu_tbl WHERE (family_no = @"& _ 
-                "family_no) AND (fami_pat_no = @fami_pat_no) AND (emergency_pat_no = 4) AND (child_edu_no = 5)"
+                "age, univ_school_val, emergency_pat_no, all_val, upall_val, (SELECT age FROM fam_stru_tbl WHERE (fam"& _ 
+                "_stru_tbl.family_no = eme_chi_edu_tbl.family_no) AND (fam_stru_tbl.fami_pat_no = eme_chi_edu_tbl.fam"& _ 
+                "i_pat_no) AND (fam_stru_tbl.fam_name = eme_chi_edu_tbl.child_edu_fs_no)) AS age FROM eme_chi_edu_tbl"& _ 
+                " WHERE (family_no = @family_no) AND (fami_pat_no = @fami_pat_no) AND (emergency_pat_no = 4) AND (chi"& _ 
+                "ld_edu_no = 5)"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(0).Parameters.Add("@family_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(0).Parameters.Add("@fami_pat_no", Global.System.Data.SqlDbType.Int)
@@ -11169,8 +11256,11 @@ Namespace moneyDataSetTableAdapters
                 "childcare_year, kind_school_mno, kind_ent_age, kind_school_val, ele_school_mno, ele_ent_age, ele_sch"& _ 
                 "ool_val, mid_school_mno, mid_ent_age, mid_school_val, high_school_mno, high_ent_age, high_school_val"& _ 
                 ", preuni_school_mno, preuni_ent_age, preuni_school_val, collenge_mno, study_mno, area_mno, univ_ent_"& _ 
-                "age, univ_school_val, emergency_pat_no, all_val, upall_val FROM eme_chi_edu_tbl WHERE (family_no = @"& _ 
-                "family_no) AND (fami_pat_no = @fami_pat_no) AND (emergency_pat_no = 4) AND (child_edu_no = 6)"
+                "age, univ_school_val, emergency_pat_no, all_val, upall_val, (SELECT age FROM fam_stru_tbl WHERE (fam"& _ 
+                "_stru_tbl.family_no = eme_chi_edu_tbl.family_no) AND (fam_stru_tbl.fami_pat_no = eme_chi_edu_tbl.fam"& _ 
+                "i_pat_no) AND (fam_stru_tbl.fam_name = eme_chi_edu_tbl.child_edu_fs_no)) AS age FROM eme_chi_edu_tbl"& _ 
+                " WHERE (family_no = @family_no) AND (fami_pat_no = @fami_pat_no) AND (emergency_pat_no = 4) AND (chi"& _ 
+                "ld_edu_no = 6)"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(0).Parameters.Add("@family_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(0).Parameters.Add("@fami_pat_no", Global.System.Data.SqlDbType.Int)

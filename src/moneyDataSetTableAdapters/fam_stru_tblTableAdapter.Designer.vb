@@ -441,7 +441,7 @@ Namespace moneyDataSetTableAdapters
             Me._commandCollection(0).Connection = Me.Connection
             Me._commandCollection(0).CommandText = "SELECT id, family_no, fami_pat_no, fam_name, relation_mno, fam_birthday, fam_job, sex_mno, age FROM "& _ 
                 "fam_stru_tbl WHERE (family_no = @family_no) AND (fami_pat_no = @fami_pat_no) AND (relation_mno LIKE "& _ 
-                "N'子供%')"
+                "'子供%')"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(0).Parameters.Add("@family_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(0).Parameters.Add("@fami_pat_no", Global.System.Data.SqlDbType.Int)
