@@ -173,11 +173,12 @@ Namespace moneyDataSetTableAdapters
             Me._commandCollection(1) = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._commandCollection(1).Connection = Me.Connection
             Me._commandCollection(1).CommandText = "SELECT id, family_no, fami_pat_no, fam_name, relation_mno, fam_birthday, fam_job, sex_mno, age FROM "& _ 
-                "fam_stru_tbl WHERE (family_no = @family_no) AND (fami_pat_no = @fami_pat_no) AND (id = @id)"
+                "fam_stru_tbl WHERE (family_no = @family_no) AND (fami_pat_no = @fami_pat_no) AND (fam_stru_no = @fam"& _ 
+                "_stru_no)"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(1).Parameters.Add("@family_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(1).Parameters.Add("@fami_pat_no", Global.System.Data.SqlDbType.Int)
-            Me._commandCollection(1).Parameters.Add("@id", Global.System.Data.SqlDbType.Int)
+            Me._commandCollection(1).Parameters.Add("@fam_stru_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(2) = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._commandCollection(2).Connection = Me.Connection
             Me._commandCollection(2).CommandText = "SELECT id, family_no, fami_pat_no, fam_name, relation_mno, fam_birthday, fam_job, sex_mno, age FROM "& _ 
@@ -227,11 +228,11 @@ Namespace moneyDataSetTableAdapters
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
          Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.[Select], false)>  _
-        Public Overloads Overridable Function GetDataBy(ByVal family_no As Integer, ByVal fami_pat_no As Integer, ByVal id As Integer) As moneyDataSet.fam_stru_tblDataTable
+        Public Overloads Overridable Function GetDataBy(ByVal family_no As Integer, ByVal fami_pat_no As Integer, ByVal fam_stru_no As Integer) As moneyDataSet.fam_stru_tblDataTable
             Me.Adapter.SelectCommand = Me.CommandCollection(1)
             Me.Adapter.SelectCommand.Parameters(0).Value = CType(family_no,Integer)
             Me.Adapter.SelectCommand.Parameters(1).Value = CType(fami_pat_no,Integer)
-            Me.Adapter.SelectCommand.Parameters(2).Value = CType(id,Integer)
+            Me.Adapter.SelectCommand.Parameters(2).Value = CType(fam_stru_no,Integer)
             Dim dataTable As moneyDataSet.fam_stru_tblDataTable = New moneyDataSet.fam_stru_tblDataTable()
             Me.Adapter.Fill(dataTable)
             Return dataTable
@@ -400,34 +401,37 @@ Namespace moneyDataSetTableAdapters
             Me._adapter.DeleteCommand.Parameters.Add("@p1", Global.System.Data.SqlDbType.Int).SourceColumn = "id"
             Me._adapter.InsertCommand = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._adapter.InsertCommand.Connection = Me.Connection
-            Me._adapter.InsertCommand.CommandText = "INSERT INTO [fam_stru_tbl] ([family_no], [fami_pat_no], [fam_name], [relation_mno], [fam_birthday], "& _ 
-                "[fam_job], [sex_mno], [age]) VALUES (@p1, @p2, @p3, @p4, @p5, @p6, @p7, @p8);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT id, family_no, "& _ 
-                "fami_pat_no, fam_name, relation_mno, fam_birthday, fam_job, sex_mno, age FROM fam_stru_tbl WHERE (id"& _ 
-                " = last_insert_rowid())"
+            Me._adapter.InsertCommand.CommandText = "INSERT INTO [fam_stru_tbl] ([family_no], [fami_pat_no], [fam_stru_no], [fam_name], [relation_mno], ["& _ 
+                "fam_birthday], [fam_job], [sex_mno], [age]) VALUES (@p1, @p2, @p3, @p4, @p5, @p6, @p7, @p8, @p9);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SE"& _ 
+                "LECT id, family_no, fami_pat_no, fam_stru_no, fam_name, relation_mno, fam_birthday, fam_job, sex_mno"& _ 
+                ", age FROM fam_stru_tbl WHERE (id = last_insert_rowid())"
             Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.InsertCommand.Parameters.Add("@p1", Global.System.Data.SqlDbType.Int).SourceColumn = "family_no"
             Me._adapter.InsertCommand.Parameters.Add("@p2", Global.System.Data.SqlDbType.Int).SourceColumn = "fami_pat_no"
-            Me._adapter.InsertCommand.Parameters.Add("@p3", Global.System.Data.SqlDbType.NVarChar).SourceColumn = "fam_name"
-            Me._adapter.InsertCommand.Parameters.Add("@p4", Global.System.Data.SqlDbType.NVarChar).SourceColumn = "relation_mno"
-            Me._adapter.InsertCommand.Parameters.Add("@p5", Global.System.Data.SqlDbType.NVarChar).SourceColumn = "fam_birthday"
-            Me._adapter.InsertCommand.Parameters.Add("@p6", Global.System.Data.SqlDbType.NVarChar).SourceColumn = "fam_job"
-            Me._adapter.InsertCommand.Parameters.Add("@p7", Global.System.Data.SqlDbType.NVarChar).SourceColumn = "sex_mno"
-            Me._adapter.InsertCommand.Parameters.Add("@p8", Global.System.Data.SqlDbType.Int).SourceColumn = "age"
+            Me._adapter.InsertCommand.Parameters.Add("@p3", Global.System.Data.SqlDbType.Int).SourceColumn = "fam_stru_no"
+            Me._adapter.InsertCommand.Parameters.Add("@p4", Global.System.Data.SqlDbType.NVarChar).SourceColumn = "fam_name"
+            Me._adapter.InsertCommand.Parameters.Add("@p5", Global.System.Data.SqlDbType.NVarChar).SourceColumn = "relation_mno"
+            Me._adapter.InsertCommand.Parameters.Add("@p6", Global.System.Data.SqlDbType.NVarChar).SourceColumn = "fam_birthday"
+            Me._adapter.InsertCommand.Parameters.Add("@p7", Global.System.Data.SqlDbType.NVarChar).SourceColumn = "fam_job"
+            Me._adapter.InsertCommand.Parameters.Add("@p8", Global.System.Data.SqlDbType.NVarChar).SourceColumn = "sex_mno"
+            Me._adapter.InsertCommand.Parameters.Add("@p9", Global.System.Data.SqlDbType.Int).SourceColumn = "age"
             Me._adapter.InsertCommand.UpdatedRowSource = Global.System.Data.UpdateRowSource.FirstReturnedRecord
             Me._adapter.UpdateCommand = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._adapter.UpdateCommand.Connection = Me.Connection
-            Me._adapter.UpdateCommand.CommandText = "UPDATE [fam_stru_tbl] SET [family_no] = @p1, [fami_pat_no] = @p2, [fam_name] = @p3, [relation_mno] ="& _ 
-                " @p4, [fam_birthday] = @p5, [fam_job] = @p6, [sex_mno] = @p7, [age] = @p8 WHERE (([id] = @p9))"
+            Me._adapter.UpdateCommand.CommandText = "UPDATE [fam_stru_tbl] SET [family_no] = @p1, [fami_pat_no] = @p2, [fam_stru_no] = @p3, [fam_name] = "& _ 
+                "@p4, [relation_mno] = @p5, [fam_birthday] = @p6, [fam_job] = @p7, [sex_mno] = @p8, [age] = @p9 WHERE"& _ 
+                " (([id] = @p10))"
             Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.UpdateCommand.Parameters.Add("@p1", Global.System.Data.SqlDbType.Int).SourceColumn = "family_no"
             Me._adapter.UpdateCommand.Parameters.Add("@p2", Global.System.Data.SqlDbType.Int).SourceColumn = "fami_pat_no"
-            Me._adapter.UpdateCommand.Parameters.Add("@p3", Global.System.Data.SqlDbType.NVarChar).SourceColumn = "fam_name"
-            Me._adapter.UpdateCommand.Parameters.Add("@p4", Global.System.Data.SqlDbType.NVarChar).SourceColumn = "relation_mno"
-            Me._adapter.UpdateCommand.Parameters.Add("@p5", Global.System.Data.SqlDbType.NVarChar).SourceColumn = "fam_birthday"
-            Me._adapter.UpdateCommand.Parameters.Add("@p6", Global.System.Data.SqlDbType.NVarChar).SourceColumn = "fam_job"
-            Me._adapter.UpdateCommand.Parameters.Add("@p7", Global.System.Data.SqlDbType.NVarChar).SourceColumn = "sex_mno"
-            Me._adapter.UpdateCommand.Parameters.Add("@p8", Global.System.Data.SqlDbType.Int).SourceColumn = "age"
-            Me._adapter.UpdateCommand.Parameters.Add("@p9", Global.System.Data.SqlDbType.Int).SourceColumn = "id"
+            Me._adapter.UpdateCommand.Parameters.Add("@p3", Global.System.Data.SqlDbType.Int).SourceColumn = "fam_stru_no"
+            Me._adapter.UpdateCommand.Parameters.Add("@p4", Global.System.Data.SqlDbType.NVarChar).SourceColumn = "fam_name"
+            Me._adapter.UpdateCommand.Parameters.Add("@p5", Global.System.Data.SqlDbType.NVarChar).SourceColumn = "relation_mno"
+            Me._adapter.UpdateCommand.Parameters.Add("@p6", Global.System.Data.SqlDbType.NVarChar).SourceColumn = "fam_birthday"
+            Me._adapter.UpdateCommand.Parameters.Add("@p7", Global.System.Data.SqlDbType.NVarChar).SourceColumn = "fam_job"
+            Me._adapter.UpdateCommand.Parameters.Add("@p8", Global.System.Data.SqlDbType.NVarChar).SourceColumn = "sex_mno"
+            Me._adapter.UpdateCommand.Parameters.Add("@p9", Global.System.Data.SqlDbType.Int).SourceColumn = "age"
+            Me._adapter.UpdateCommand.Parameters.Add("@p10", Global.System.Data.SqlDbType.Int).SourceColumn = "id"
         End Sub
         
         Private Sub InitConnection()
@@ -439,9 +443,9 @@ Namespace moneyDataSetTableAdapters
             Me._commandCollection = New Global.System.Data.SqlServerCe.SqlCeCommand(0) {}
             Me._commandCollection(0) = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._commandCollection(0).Connection = Me.Connection
-            Me._commandCollection(0).CommandText = "SELECT id, family_no, fami_pat_no, fam_name, relation_mno, fam_birthday, fam_job, sex_mno, age FROM "& _ 
-                "fam_stru_tbl WHERE (family_no = @family_no) AND (fami_pat_no = @fami_pat_no) AND (relation_mno LIKE "& _ 
-                "'子供%')"
+            Me._commandCollection(0).CommandText = "SELECT id, family_no, fami_pat_no, fam_stru_no, fam_name, relation_mno, fam_birthday, fam_job, sex_m"& _ 
+                "no, age FROM fam_stru_tbl WHERE (family_no = @family_no) AND (fami_pat_no = @fami_pat_no) AND (relat"& _ 
+                "ion_mno LIKE '子供%')"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(0).Parameters.Add("@family_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(0).Parameters.Add("@fami_pat_no", Global.System.Data.SqlDbType.Int)

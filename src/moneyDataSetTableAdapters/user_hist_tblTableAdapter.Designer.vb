@@ -126,30 +126,28 @@ Namespace moneyDataSetTableAdapters
             Me._adapter.DeleteCommand.Parameters.Add("@p1", Global.System.Data.SqlDbType.Int).SourceColumn = "user_hist_no"
             Me._adapter.InsertCommand = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._adapter.InsertCommand.Connection = Me.Connection
-            Me._adapter.InsertCommand.CommandText = "INSERT INTO [user_hist_tbl] ([user_no], [version_number], [update_date], [degree], [fp_name], [expre"& _ 
-                "ss], [adress], [tel], [fax], [mail], [url], [store], [status_flg], [pass], [start_date], [net_id]) V"& _ 
-                "ALUES (@p1, @p2, @p3, @p4, @p5, @p6, @p7, @p8, @p9, @p10, @p11, @p12, @p13, @p14, @p15, @p16);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELEC"& _ 
-                "T user_no, user_hist_no, version_number, update_date, degree, fp_name, express, adress, tel, fax, ma"& _ 
-                "il, url, store, status_flg, pass, start_date, net_id FROM user_hist_tbl WHERE (user_hist_no = last_i"& _ 
-                "nsert_rowid())"
+            Me._adapter.InsertCommand.CommandText = "INSERT INTO [user_hist_tbl] ([user_no], [user_hist_no], [version_number], [update_date], [degree], ["& _ 
+                "fp_name], [express], [adress], [tel], [fax], [mail], [url], [store], [status_flg], [pass], [start_da"& _ 
+                "te], [net_id]) VALUES (@p1, @p2, @p3, @p4, @p5, @p6, @p7, @p8, @p9, @p10, @p11, @p12, @p13, @p14, @p"& _ 
+                "15, @p16, @p17)"
             Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.InsertCommand.Parameters.Add("@p1", Global.System.Data.SqlDbType.Int).SourceColumn = "user_no"
-            Me._adapter.InsertCommand.Parameters.Add("@p2", Global.System.Data.SqlDbType.NVarChar).SourceColumn = "version_number"
-            Me._adapter.InsertCommand.Parameters.Add("@p3", Global.System.Data.SqlDbType.NVarChar).SourceColumn = "update_date"
-            Me._adapter.InsertCommand.Parameters.Add("@p4", Global.System.Data.SqlDbType.NVarChar).SourceColumn = "degree"
-            Me._adapter.InsertCommand.Parameters.Add("@p5", Global.System.Data.SqlDbType.NVarChar).SourceColumn = "fp_name"
-            Me._adapter.InsertCommand.Parameters.Add("@p6", Global.System.Data.SqlDbType.NVarChar).SourceColumn = "express"
-            Me._adapter.InsertCommand.Parameters.Add("@p7", Global.System.Data.SqlDbType.NVarChar).SourceColumn = "adress"
-            Me._adapter.InsertCommand.Parameters.Add("@p8", Global.System.Data.SqlDbType.NVarChar).SourceColumn = "tel"
-            Me._adapter.InsertCommand.Parameters.Add("@p9", Global.System.Data.SqlDbType.NVarChar).SourceColumn = "fax"
-            Me._adapter.InsertCommand.Parameters.Add("@p10", Global.System.Data.SqlDbType.NVarChar).SourceColumn = "mail"
-            Me._adapter.InsertCommand.Parameters.Add("@p11", Global.System.Data.SqlDbType.NVarChar).SourceColumn = "url"
-            Me._adapter.InsertCommand.Parameters.Add("@p12", Global.System.Data.SqlDbType.NVarChar).SourceColumn = "store"
-            Me._adapter.InsertCommand.Parameters.Add("@p13", Global.System.Data.SqlDbType.NVarChar).SourceColumn = "status_flg"
-            Me._adapter.InsertCommand.Parameters.Add("@p14", Global.System.Data.SqlDbType.NVarChar).SourceColumn = "pass"
-            Me._adapter.InsertCommand.Parameters.Add("@p15", Global.System.Data.SqlDbType.NVarChar).SourceColumn = "start_date"
-            Me._adapter.InsertCommand.Parameters.Add("@p16", Global.System.Data.SqlDbType.NVarChar).SourceColumn = "net_id"
-            Me._adapter.InsertCommand.UpdatedRowSource = Global.System.Data.UpdateRowSource.FirstReturnedRecord
+            Me._adapter.InsertCommand.Parameters.Add("@p2", Global.System.Data.SqlDbType.Int).SourceColumn = "user_hist_no"
+            Me._adapter.InsertCommand.Parameters.Add("@p3", Global.System.Data.SqlDbType.NVarChar).SourceColumn = "version_number"
+            Me._adapter.InsertCommand.Parameters.Add("@p4", Global.System.Data.SqlDbType.NVarChar).SourceColumn = "update_date"
+            Me._adapter.InsertCommand.Parameters.Add("@p5", Global.System.Data.SqlDbType.NVarChar).SourceColumn = "degree"
+            Me._adapter.InsertCommand.Parameters.Add("@p6", Global.System.Data.SqlDbType.NVarChar).SourceColumn = "fp_name"
+            Me._adapter.InsertCommand.Parameters.Add("@p7", Global.System.Data.SqlDbType.NVarChar).SourceColumn = "express"
+            Me._adapter.InsertCommand.Parameters.Add("@p8", Global.System.Data.SqlDbType.NVarChar).SourceColumn = "adress"
+            Me._adapter.InsertCommand.Parameters.Add("@p9", Global.System.Data.SqlDbType.NVarChar).SourceColumn = "tel"
+            Me._adapter.InsertCommand.Parameters.Add("@p10", Global.System.Data.SqlDbType.NVarChar).SourceColumn = "fax"
+            Me._adapter.InsertCommand.Parameters.Add("@p11", Global.System.Data.SqlDbType.NVarChar).SourceColumn = "mail"
+            Me._adapter.InsertCommand.Parameters.Add("@p12", Global.System.Data.SqlDbType.NVarChar).SourceColumn = "url"
+            Me._adapter.InsertCommand.Parameters.Add("@p13", Global.System.Data.SqlDbType.NVarChar).SourceColumn = "store"
+            Me._adapter.InsertCommand.Parameters.Add("@p14", Global.System.Data.SqlDbType.NVarChar).SourceColumn = "status_flg"
+            Me._adapter.InsertCommand.Parameters.Add("@p15", Global.System.Data.SqlDbType.NVarChar).SourceColumn = "pass"
+            Me._adapter.InsertCommand.Parameters.Add("@p16", Global.System.Data.SqlDbType.NVarChar).SourceColumn = "start_date"
+            Me._adapter.InsertCommand.Parameters.Add("@p17", Global.System.Data.SqlDbType.NVarChar).SourceColumn = "net_id"
             Me._adapter.UpdateCommand = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._adapter.UpdateCommand.Connection = Me.Connection
             Me._adapter.UpdateCommand.CommandText = "UPDATE [user_hist_tbl] SET [user_no] = @p1, [version_number] = @p2, [update_date] = @p3, [degree] = "& _ 
