@@ -217,11 +217,31 @@ Namespace moneyDataSetTableAdapters
                 "mon, qua_premium_mon, thqua_premium_mon, join_able_year, base_pension, mon_ave, multi_fact1, earning"& _ 
                 "s_153mon, ave_stand_rem, multi_fact2, earnings_154mon, val, slide_mon_ave, slide_multi_fact1, slide_"& _ 
                 "153mon, slide_ave_stand_rem, slide_multi_fact2, slide_154mon, slide_val, employ_pension, fami_pat_no"& _ 
-                " FROM pension_cal_tbl WHERE (family_no = @family_no) AND (fami_pat_no = @fami_pat_no)"
+                " FROM pension_cal_tbl WHERE (family_no = @family_no) AND (fami_pat_no = @fami_pat_no) AND (fs_type_n"& _ 
+                "o = @fs_type_no)"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(0).Parameters.Add("@family_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(0).Parameters.Add("@fami_pat_no", Global.System.Data.SqlDbType.Int)
+            Me._commandCollection(0).Parameters.Add("@fs_type_no", Global.System.Data.SqlDbType.NVarChar)
         End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Overloads Overridable Function Fill(ByVal dataTable As moneyDataSet.pension_cal_tblDataTable, ByVal family_no As Integer, ByVal fami_pat_no As Integer, ByVal fs_type_no As String) As Integer
+            Me.Adapter.SelectCommand = Me.CommandCollection(0)
+            Me.Adapter.SelectCommand.Parameters(0).Value = CType(family_no,Integer)
+            Me.Adapter.SelectCommand.Parameters(1).Value = CType(fami_pat_no,Integer)
+            If (fs_type_no Is Nothing) Then
+                Me.Adapter.SelectCommand.Parameters(2).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.SelectCommand.Parameters(2).Value = CType(fs_type_no,String)
+            End If
+            If (Me.ClearBeforeFill = true) Then
+                dataTable.Clear
+            End If
+            Dim returnValue As Integer = Me.Adapter.Fill(dataTable)
+            Return returnValue
+        End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
