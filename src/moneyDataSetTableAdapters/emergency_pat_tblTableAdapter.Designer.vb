@@ -262,10 +262,10 @@ Namespace moneyDataSetTableAdapters
             Me._commandCollection(5).Parameters.Add("@Original_fami_pat_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(6) = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._commandCollection(6).Connection = Me.Connection
-            Me._commandCollection(6).CommandText = "UPDATE emergency_pat_tbl SET second_life_all = @second_life_all WHERE (family_no = @Original_family_"& _ 
+            Me._commandCollection(6).CommandText = "UPDATE emergency_pat_tbl SET second_life_val = @second_life_val WHERE (family_no = @Original_family_"& _ 
                 "no) AND (fami_pat_no = @Original_fami_pat_no) AND (emergency_pat_no = 1)"
             Me._commandCollection(6).CommandType = Global.System.Data.CommandType.Text
-            Me._commandCollection(6).Parameters.Add("@second_life_all", Global.System.Data.SqlDbType.Int)
+            Me._commandCollection(6).Parameters.Add("@second_life_val", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(6).Parameters.Add("@Original_family_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(6).Parameters.Add("@Original_fami_pat_no", Global.System.Data.SqlDbType.Int)
         End Sub
@@ -398,9 +398,9 @@ Namespace moneyDataSetTableAdapters
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Overridable Function second_life_all_up(ByVal second_life_all As Integer, ByVal Original_family_no As Integer, ByVal Original_fami_pat_no As Integer) As Integer
+        Public Overloads Overridable Function second_life_all_up(ByVal second_life_val As Integer, ByVal Original_family_no As Integer, ByVal Original_fami_pat_no As Integer) As Integer
             Dim command As Global.System.Data.SqlServerCe.SqlCeCommand = Me.CommandCollection(6)
-            command.Parameters(0).Value = CType(second_life_all,Integer)
+            command.Parameters(0).Value = CType(second_life_val,Integer)
             command.Parameters(1).Value = CType(Original_family_no,Integer)
             command.Parameters(2).Value = CType(Original_fami_pat_no,Integer)
             Dim previousConnectionState As Global.System.Data.ConnectionState = command.Connection.State
@@ -690,10 +690,10 @@ Namespace moneyDataSetTableAdapters
             Me._commandCollection(5).Parameters.Add("@Original_fami_pat_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(6) = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._commandCollection(6).Connection = Me.Connection
-            Me._commandCollection(6).CommandText = "UPDATE emergency_pat_tbl SET second_life_all = @second_life_all WHERE (family_no = @Original_family_"& _ 
+            Me._commandCollection(6).CommandText = "UPDATE emergency_pat_tbl SET second_life_val = @second_life_val WHERE (family_no = @Original_family_"& _ 
                 "no) AND (fami_pat_no = @Original_fami_pat_no) AND (emergency_pat_no = 2)"
             Me._commandCollection(6).CommandType = Global.System.Data.CommandType.Text
-            Me._commandCollection(6).Parameters.Add("@second_life_all", Global.System.Data.SqlDbType.Int)
+            Me._commandCollection(6).Parameters.Add("@second_life_val", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(6).Parameters.Add("@Original_family_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(6).Parameters.Add("@Original_fami_pat_no", Global.System.Data.SqlDbType.Int)
         End Sub
@@ -826,9 +826,9 @@ Namespace moneyDataSetTableAdapters
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Overridable Function second_life_all_up(ByVal second_life_all As Integer, ByVal Original_family_no As Integer, ByVal Original_fami_pat_no As Integer) As Integer
+        Public Overloads Overridable Function second_life_all_up(ByVal second_life_val As Integer, ByVal Original_family_no As Integer, ByVal Original_fami_pat_no As Integer) As Integer
             Dim command As Global.System.Data.SqlServerCe.SqlCeCommand = Me.CommandCollection(6)
-            command.Parameters(0).Value = CType(second_life_all,Integer)
+            command.Parameters(0).Value = CType(second_life_val,Integer)
             command.Parameters(1).Value = CType(Original_family_no,Integer)
             command.Parameters(2).Value = CType(Original_fami_pat_no,Integer)
             Dim previousConnectionState As Global.System.Data.ConnectionState = command.Connection.State
@@ -1118,10 +1118,10 @@ Namespace moneyDataSetTableAdapters
             Me._commandCollection(5).Parameters.Add("@Original_fami_pat_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(6) = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._commandCollection(6).Connection = Me.Connection
-            Me._commandCollection(6).CommandText = "UPDATE emergency_pat_tbl SET second_life_all = @second_life_all WHERE (family_no = @Original_family_"& _ 
+            Me._commandCollection(6).CommandText = "UPDATE emergency_pat_tbl SET second_life_val = @second_life_val WHERE (family_no = @Original_family_"& _ 
                 "no) AND (fami_pat_no = @Original_fami_pat_no) AND (emergency_pat_no = 3)"
             Me._commandCollection(6).CommandType = Global.System.Data.CommandType.Text
-            Me._commandCollection(6).Parameters.Add("@second_life_all", Global.System.Data.SqlDbType.Int)
+            Me._commandCollection(6).Parameters.Add("@second_life_val", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(6).Parameters.Add("@Original_family_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(6).Parameters.Add("@Original_fami_pat_no", Global.System.Data.SqlDbType.Int)
         End Sub
@@ -1254,9 +1254,9 @@ Namespace moneyDataSetTableAdapters
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Overridable Function second_life_all_up(ByVal second_life_all As Integer, ByVal Original_family_no As Integer, ByVal Original_fami_pat_no As Integer) As Integer
+        Public Overloads Overridable Function second_life_all_up(ByVal second_life_val As Integer, ByVal Original_family_no As Integer, ByVal Original_fami_pat_no As Integer) As Integer
             Dim command As Global.System.Data.SqlServerCe.SqlCeCommand = Me.CommandCollection(6)
-            command.Parameters(0).Value = CType(second_life_all,Integer)
+            command.Parameters(0).Value = CType(second_life_val,Integer)
             command.Parameters(1).Value = CType(Original_family_no,Integer)
             command.Parameters(2).Value = CType(Original_fami_pat_no,Integer)
             Dim previousConnectionState As Global.System.Data.ConnectionState = command.Connection.State
