@@ -7,7 +7,7 @@ Partial Public Class Form1
     Friend WithEvents Eme_chi_edu_tbl4_4TableAdapter As MONEY_BALANCE_PLANNING.moneyDataSetTableAdapters.eme_chi_edu_tbl4_4TableAdapter
     Friend WithEvents subinc_chi_edu_all_upval_label4 As System.Windows.Forms.Label
 
-    Private Sub subinc_chi_edu_ele_school_val4_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub subinc_chi_edu_ele_school_val4_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles subinc_chi_edu_ele_school_val4.Validated
         ' The edit is committed and saved before any GetData call, because those queries read the
         ' database, not the bound row.
         Me.Eme_chi_edu_tbl4_4BindingSource.EndEdit()

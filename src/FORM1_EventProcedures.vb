@@ -3,7 +3,7 @@ Partial Public Class Form1
 
     Friend WithEvents chi_edu_ele_school_val2 As System.Windows.Forms.TextBox
 
-    Private Sub chi_edu_study_mno7_Leave(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub chi_edu_study_mno7_Leave(ByVal sender As Object, ByVal e As EventArgs) Handles chi_edu_study_mno7.Leave
 
         ' The control's value is validated and pushed into the bound row, then the pending edit is
         ' ended so that UpdateAll sees the change and writes it. Without EndEdit the edit would
@@ -13,7 +13,7 @@ Partial Public Class Form1
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
     End Sub
 
-    Private Sub chi_edu_area_mno7_Leave(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub chi_edu_area_mno7_Leave(ByVal sender As Object, ByVal e As EventArgs) Handles chi_edu_area_mno7.Leave
 
         Me.Validate()
         Me.Child_edu_tbl7BindingSource.EndEdit()
@@ -24,84 +24,84 @@ Partial Public Class Form1
     ''' This has the same steps as the handlers above, but for the rows bound through
     ''' Child_edu_tbl8BindingSource.
     ''' </summary>
-    Private Sub chi_edu_kind_school_mno8_Leave(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub chi_edu_kind_school_mno8_Leave(ByVal sender As Object, ByVal e As EventArgs) Handles chi_edu_kind_school_mno8.Leave
 
         Me.Validate()
         Me.Child_edu_tbl8BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
     End Sub
 
-    Private Sub chi_edu_ele_school_mno8_Leave(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub chi_edu_ele_school_mno8_Leave(ByVal sender As Object, ByVal e As EventArgs) Handles chi_edu_ele_school_mno8.Leave
 
         Me.Validate()
         Me.Child_edu_tbl8BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
     End Sub
 
-    Private Sub chi_edu_mid_school_mno8_Leave(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub chi_edu_mid_school_mno8_Leave(ByVal sender As Object, ByVal e As EventArgs) Handles chi_edu_mid_school_mno8.Leave
 
         Me.Validate()
         Me.Child_edu_tbl8BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
     End Sub
 
-    Private Sub chi_edu_high_school_mno8_Leave(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub chi_edu_high_school_mno8_Leave(ByVal sender As Object, ByVal e As EventArgs) Handles chi_edu_high_school_mno8.Leave
 
         Me.Validate()
         Me.Child_edu_tbl8BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
     End Sub
 
-    Private Sub chi_edu_college_mno8_Leave(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub chi_edu_college_mno8_Leave(ByVal sender As Object, ByVal e As EventArgs) Handles chi_edu_college_mno8.Leave
 
         Me.Validate()
         Me.Child_edu_tbl8BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
     End Sub
 
-    Private Sub chi_edu_study_mno8_Leave(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub chi_edu_study_mno8_Leave(ByVal sender As Object, ByVal e As EventArgs) Handles chi_edu_study_mno8.Leave
 
         Me.Validate()
         Me.Child_edu_tbl8BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
     End Sub
 
-    Private Sub chi_edu_area_mno8_Leave(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub chi_edu_area_mno8_Leave(ByVal sender As Object, ByVal e As EventArgs) Handles chi_edu_area_mno8.Leave
 
         Me.Validate()
         Me.Child_edu_tbl8BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
     End Sub
 
-    Private Sub chi_edu_kind_school_val2_Validated(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub chi_edu_kind_school_val2_Validated(ByVal sender As Object, ByVal e As EventArgs) Handles chi_edu_kind_school_val2.Validated
 
     End Sub
 
-    Private Sub chi_edu_kind_school_val3_Validated(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub chi_edu_kind_school_val3_Validated(ByVal sender As Object, ByVal e As EventArgs) Handles chi_edu_kind_school_val3.Validated
 
     End Sub
 
-    Private Sub chi_edu_kind_school_val4_Validated(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub chi_edu_kind_school_val4_Validated(ByVal sender As Object, ByVal e As EventArgs) Handles chi_edu_kind_school_val4.Validated
 
     End Sub
 
-    Private Sub chi_edu_kind_school_val5_Validated(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub chi_edu_kind_school_val5_Validated(ByVal sender As Object, ByVal e As EventArgs) Handles chi_edu_kind_school_val5.Validated
 
     End Sub
 
-    Private Sub chi_edu_kind_school_val6_Validated(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub chi_edu_kind_school_val6_Validated(ByVal sender As Object, ByVal e As EventArgs) Handles chi_edu_kind_school_val6.Validated
 
     End Sub
 
-    Private Sub chi_edu_kind_school_val7_Validated(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub chi_edu_kind_school_val7_Validated(ByVal sender As Object, ByVal e As EventArgs) Handles chi_edu_kind_school_val7.Validated
 
     End Sub
 
-    Private Sub chi_edu_kind_school_val8_Validated(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub chi_edu_kind_school_val8_Validated(ByVal sender As Object, ByVal e As EventArgs) Handles chi_edu_kind_school_val8.Validated
 
     End Sub
 
-    Private Sub chi_edu_ele_school_val2_Validated(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub chi_edu_ele_school_val2_Validated(ByVal sender As Object, ByVal e As EventArgs) Handles chi_edu_ele_school_val2.Validated
 
 
         ' The edit is committed and saved first, because the GetData call below reads the row back

@@ -13,7 +13,7 @@ Partial Public Class Form1
     ''' education, pattern, growth-rate and family-structure tables for the selected family and
     ''' pattern, because row 0 of each is read without a count check.
     ''' </summary>
-    Private Sub chi_edu_mid_school_val5_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub chi_edu_mid_school_val5_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles chi_edu_mid_school_val5.Validated
         ' EndEdit must run before UpdateAll. Otherwise the amount just typed has not reached the
         ' dataset, and the old cost is saved.
         Me.Child_edu_tbl5BindingSource.EndEdit()
@@ -213,7 +213,7 @@ Partial Public Class Form1
     ''' Does the same steps as child 5's handler, but for child 6: its own binding source, table
     ''' adapter, text box and labels, and child number 6 in the reload.
     ''' </summary>
-    Private Sub chi_edu_mid_school_val6_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub chi_edu_mid_school_val6_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles chi_edu_mid_school_val6.Validated
         ' As for child 5, EndEdit must come before UpdateAll, or the new amount is not saved.
         Me.Child_edu_tbl6BindingSource.EndEdit()
 

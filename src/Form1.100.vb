@@ -11,7 +11,7 @@ Partial Public Class Form1
     ''' into yearly amounts, inflates each year by education_up_per, saves the amounts, and
     ''' refreshes the education totals.
     ''' </summary>
-    Private Sub maininc_chi_edu_college_school_val8_Validated(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub maininc_chi_edu_college_school_val8_Validated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles maininc_chi_edu_college_school_val8.Validated
         ' EndEdit commits the pending value into the dataset before UpdateAll writes it, so
         ' the reads below see the entry.
         Me.Eme_chi_edu_tbl3_8BindingSource.EndEdit()
@@ -341,7 +341,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' This keeps the support list to six entries.
     ''' </summary>
-    Private Sub maininc_child_mar_datalist_CellBeginEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellCancelEventArgs)
+    Private Sub maininc_child_mar_datalist_CellBeginEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellCancelEventArgs) Handles maininc_child_mar_datalist.CellBeginEdit
         ' Once the grid holds seven rows, editing from the seventh row on is cancelled.
         If maininc_child_mar_datalist.RowCount >= 7 And e.RowIndex >= 6 Then
             MessageBox.Show("本人就労不能の場合のお子様への援助情報は6件までしか登録できません。")
@@ -401,7 +401,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub maininc_child_mar_datalist_DefaultValuesNeeded(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs)
+    Private Sub maininc_child_mar_datalist_DefaultValuesNeeded(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles maininc_child_mar_datalist.DefaultValuesNeeded
         e.Row.Cells("mainincchildmar_family_no_colum").Value = Me.plan_sel_family_no.Text
         e.Row.Cells("mainincchildmar_fami_pat_no_colum").Value = Me.sel_fami_pat_no.Text
         ' This pattern number must stay in step with the 3 passed to hope_aid_year_up in
@@ -409,7 +409,7 @@ Partial Public Class Form1
         e.Row.Cells("mainincchildmar_emergency_pat_no_colum").Value = 3
     End Sub
 
-    Private Sub maininc_child_mar_datalist_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub maininc_child_mar_datalist_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles maininc_child_mar_datalist.CellEnter
         Dim ime_cols() As Integer = {1, 2, 3}
         obj.RSet(Me.maininc_child_mar_datalist, ime_cols)
         Select Case e.ColumnIndex

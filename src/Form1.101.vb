@@ -14,7 +14,7 @@ Partial Public Class Form1
     Friend WithEvents Eme_chi_edu_tbl4_1TableAdapter As MONEY_BALANCE_PLANNING.moneyDataSetTableAdapters.eme_chi_edu_tbl4_1TableAdapter
     Friend WithEvents subinc_chi_edu_all_upval_label1 As System.Windows.Forms.Label
 
-    Private Sub subinc_arrd_found_c1_aft_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub subinc_arrd_found_c1_aft_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles subinc_arrd_found_c1_aft.Validated
         ' Validate commits the control's pending value, and EndEdit then pushes it into the row.
         ' UpdateAll sees the edit only if both run first.
         Me.Validate()
@@ -27,7 +27,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub subinc_arrd_found_c1_all_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub subinc_arrd_found_c1_all_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles subinc_arrd_found_c1_all.Leave
 
         Me.Validate()
         Me.Arrdfoundtbl3BindingSource.EndEdit()
@@ -35,7 +35,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub subinc_arrd_found_c2_combo_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub subinc_arrd_found_c2_combo_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles subinc_arrd_found_c2_combo.Leave
 
         Me.Validate()
         Me.Arrdfoundtbl3BindingSource.EndEdit()
@@ -43,7 +43,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub subinc_arrd_found_c2_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub subinc_arrd_found_c2_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles subinc_arrd_found_c2.Validated
         Me.Validate()
         Me.Arrdfoundtbl3BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
@@ -51,7 +51,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub subinc_chi_edu_school_test_val_btn1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub subinc_chi_edu_school_test_val_btn1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles subinc_chi_edu_school_test_val_btn1.Click
 
         Dim psi As New ProcessStartInfo
         Dim p As New Process
@@ -91,7 +91,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub subinc_chi_edu_kind_val_det_btn1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub subinc_chi_edu_kind_val_det_btn1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles subinc_chi_edu_kind_val_det_btn1.Click
 
         ' Form8 receives the selection through its text boxes, and every detail button sends the
         ' same edu_type 1 and status_type 4.
@@ -106,7 +106,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub subinc_chi_edu_ele_val_det_btn1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub subinc_chi_edu_ele_val_det_btn1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles subinc_chi_edu_ele_val_det_btn1.Click
         Form8.family_no_text.Text = plan_sel_family_no.Text
         Form8.fami_pat_no_text.Text = sel_fami_pat_no.Text
 
@@ -117,7 +117,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub subinc_chi_edu_mid_val_det_btn1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub subinc_chi_edu_mid_val_det_btn1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles subinc_chi_edu_mid_val_det_btn1.Click
         Form8.family_no_text.Text = plan_sel_family_no.Text
         Form8.fami_pat_no_text.Text = sel_fami_pat_no.Text
 
@@ -128,7 +128,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub subinc_chi_edu_high_val_det_btn1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub subinc_chi_edu_high_val_det_btn1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles subinc_chi_edu_high_val_det_btn1.Click
         Form8.family_no_text.Text = plan_sel_family_no.Text
         Form8.fami_pat_no_text.Text = sel_fami_pat_no.Text
 
@@ -139,7 +139,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub subinc_chi_edu_college_val_det_btn1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub subinc_chi_edu_college_val_det_btn1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles subinc_chi_edu_college_val_det_btn1.Click
         Form8.family_no_text.Text = plan_sel_family_no.Text
         Form8.fami_pat_no_text.Text = sel_fami_pat_no.Text
 
@@ -155,49 +155,49 @@ Partial Public Class Form1
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
     End Sub
 
-    Private Sub subinc_chi_edu_kind_school_mno1_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub subinc_chi_edu_kind_school_mno1_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles subinc_chi_edu_kind_school_mno1.Leave
         Me.Validate()
         Me.Eme_chi_edu_tbl4_1BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
     End Sub
 
-    Private Sub subinc_chi_edu_ele_school_mno1_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub subinc_chi_edu_ele_school_mno1_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles subinc_chi_edu_ele_school_mno1.Leave
         Me.Validate()
         Me.Eme_chi_edu_tbl4_1BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
     End Sub
 
-    Private Sub subinc_chi_edu_mid_school_mno1_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub subinc_chi_edu_mid_school_mno1_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles subinc_chi_edu_mid_school_mno1.Leave
         Me.Validate()
         Me.Eme_chi_edu_tbl4_1BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
     End Sub
 
-    Private Sub subinc_chi_edu_high_school_mno1_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub subinc_chi_edu_high_school_mno1_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles subinc_chi_edu_high_school_mno1.Leave
         Me.Validate()
         Me.Eme_chi_edu_tbl4_1BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
     End Sub
 
-    Private Sub subinc_chi_edu_college_mno1_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub subinc_chi_edu_college_mno1_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles subinc_chi_edu_college_mno1.Leave
         Me.Validate()
         Me.Eme_chi_edu_tbl4_1BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
     End Sub
 
-    Private Sub subinc_chi_edu_study_mno1_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub subinc_chi_edu_study_mno1_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles subinc_chi_edu_study_mno1.Leave
         Me.Validate()
         Me.Eme_chi_edu_tbl4_1BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
     End Sub
 
-    Private Sub subinc_chi_edu_area_mno1_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub subinc_chi_edu_area_mno1_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles subinc_chi_edu_area_mno1.Leave
         Me.Validate()
         Me.Eme_chi_edu_tbl4_1BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
     End Sub
 
-    Private Sub subinc_chi_edu_kind_school_val1_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub subinc_chi_edu_kind_school_val1_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles subinc_chi_edu_kind_school_val1.Validated
 
     End Sub
 
@@ -205,7 +205,7 @@ Partial Public Class Form1
     ''' Runs after the elementary-school total is edited: saves it, spreads it over the school
     ''' years, applies the yearly rise, stores both sets of figures, then refreshes the totals.
     ''' </summary>
-    Private Sub subinc_chi_edu_ele_school_val1_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub subinc_chi_edu_ele_school_val1_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles subinc_chi_edu_ele_school_val1.Validated
         ' This already runs after validation, so EndEdit alone moves the edited value into the row
         ' before UpdateAll writes it.
         Me.Eme_chi_edu_tbl4_1BindingSource.EndEdit()

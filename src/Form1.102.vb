@@ -11,7 +11,7 @@ Partial Public Class Form1
     ''' overall calculation. An empty result from any read below makes its (0) index throw, and
     ''' non-numeric key or amount text makes CInt or CDbl throw.
     ''' </summary>
-    Private Sub subinc_chi_edu_mid_school_val1_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub subinc_chi_edu_mid_school_val1_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles subinc_chi_edu_mid_school_val1.Validated
         ' Pending edits are committed and saved first, because the reads below query the database.
         ' Reading before saving would compute from the older stored values.
         Me.Eme_chi_edu_tbl4_1BindingSource.EndEdit()
@@ -212,7 +212,7 @@ Partial Public Class Form1
     ''' High-school counterpart of the middle-school handler, with the same steps, keyed on 高校 and
     ''' the high-school amount.
     ''' </summary>
-    Private Sub subinc_chi_edu_high_school_val1_Validated(sender As Object, e As EventArgs)
+    Private Sub subinc_chi_edu_high_school_val1_Validated(sender As Object, e As EventArgs) Handles subinc_chi_edu_high_school_val1.Validated
         Me.Eme_chi_edu_tbl4_1BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
         Dim Eme_chi_edu_tbl4_1DataTable = Me.Eme_chi_edu_tbl4_1TableAdapter.GetData(CInt(Me.plan_sel_family_no.Text), _

@@ -20,7 +20,7 @@ Partial Public Class Form1
     ''' lookup reads row 0, so an empty result for the selected family and pattern throws.
     ''' Non-numeric text in the two number boxes makes CInt throw.
     ''' </summary>
-    Private Sub subinc_chi_edu_college_school_val1_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub subinc_chi_edu_college_school_val1_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles subinc_chi_edu_college_school_val1.Validated
         Dim dayear As Double
         Dim otheryear As Double
         Dim almoney As Double
@@ -390,7 +390,7 @@ Partial Public Class Form1
     ''' Buttons btn2 to btn8 all open the same PDF with identical code, so a change to the path or
     ''' the launch must be repeated in each handler.
     ''' </summary>
-    Private Sub subinc_chi_edu_school_test_val_btn2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub subinc_chi_edu_school_test_val_btn2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles subinc_chi_edu_school_test_val_btn2.Click
         Dim psi As New ProcessStartInfo()
         Dim myProcess As New Process()
 
@@ -427,7 +427,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub subinc_chi_edu_school_test_val_btn3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub subinc_chi_edu_school_test_val_btn3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles subinc_chi_edu_school_test_val_btn3.Click
 
 
         Dim psi As New ProcessStartInfo()
@@ -458,7 +458,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub subinc_chi_edu_school_test_val_btn4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub subinc_chi_edu_school_test_val_btn4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles subinc_chi_edu_school_test_val_btn4.Click
 
 
         Dim psi As New ProcessStartInfo()
@@ -489,7 +489,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub subinc_chi_edu_school_test_val_btn5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub subinc_chi_edu_school_test_val_btn5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles subinc_chi_edu_school_test_val_btn5.Click
 
         Dim psi As New ProcessStartInfo()
         Dim myProcess As New Process()
@@ -518,7 +518,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub subinc_chi_edu_school_test_val_btn6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub subinc_chi_edu_school_test_val_btn6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles subinc_chi_edu_school_test_val_btn6.Click
 
         Dim psi As New ProcessStartInfo()
         Dim myProcess As New Process()
@@ -547,7 +547,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub subinc_chi_edu_school_test_val_btn7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub subinc_chi_edu_school_test_val_btn7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles subinc_chi_edu_school_test_val_btn7.Click
 
         Dim psi As New ProcessStartInfo()
         Dim myProcess As New Process()
@@ -577,7 +577,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub subinc_chi_edu_school_test_val_btn8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub subinc_chi_edu_school_test_val_btn8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles subinc_chi_edu_school_test_val_btn8.Click
 
         Dim psi As New ProcessStartInfo()
         Dim myProcess As New Process()

@@ -10,7 +10,7 @@ Partial Public Class Form1
 
 
     '被教育者用g(学校)
-    Private Sub subinc_chi_edu_ele_school_val3_Validated(sender As Object, e As System.EventArgs)
+    Private Sub subinc_chi_edu_ele_school_val3_Validated(sender As Object, e As System.EventArgs) Handles subinc_chi_edu_ele_school_val3.Validated
         ' Commits the pending text-box edit into the DataSet before UpdateAll writes it. The rows
         ' are then re-read so tbl409 holds the saved values. Without EndEdit the new amount would
         ' not reach the database.

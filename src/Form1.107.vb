@@ -12,7 +12,7 @@ Partial Public Class Form1
     ''' amounts for grades 1 to 6, applies the yearly increase, and stores both sets. It then stores
     ''' and shows the totals and triggers the recalculation.
     ''' </summary>
-    Private Sub subinc_chi_edu_ele_school_val5_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub subinc_chi_edu_ele_school_val5_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles subinc_chi_edu_ele_school_val5.Validated
         '子どもの小学校の授業料を入力した時、計算結果を再表示する
         Eme_chi_edu_tbl4_5BindingSource.EndEdit()
         ' Pending edits are saved before any read, so the rows read back below include the amount

@@ -10,7 +10,7 @@ Partial Public Class Form1
     ''' Fires after the elementary-school cost box validates. It saves the edit, spreads the cost
     ''' over the remaining school years with inflation, stores the result and refreshes the totals.
     ''' </summary>
-    Private Sub subinc_chi_edu_ele_school_val7_Validated(sender As System.Object, e As System.EventArgs)
+    Private Sub subinc_chi_edu_ele_school_val7_Validated(sender As System.Object, e As System.EventArgs) Handles subinc_chi_edu_ele_school_val7.Validated
         ' EndEdit has to come before UpdateAll so the typed value is in the dataset when it is
         ' saved. The queries below read from the database, so without the save they would see the
         ' old cost.

@@ -11,7 +11,7 @@ Partial Public Class Form1
     ''' Runs after the elementary cost box validates. It saves the entry, splits it over six grades,
     ''' inflates each year, stores the amounts and totals, then refreshes the overall plan.
     ''' </summary>
-    Private Sub subinc_chi_edu_ele_school_val8_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub subinc_chi_edu_ele_school_val8_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles subinc_chi_edu_ele_school_val8.Validated
 
         ' The edit must be committed and saved before the reads below, because those reads query
         ' the database, not the in-memory DataSet. Without this step the old value would be
@@ -291,7 +291,7 @@ Partial Public Class Form1
     ''' Junior-high counterpart of the elementary handler, with three grades. A child still in
     ''' elementary school is placed by age.
     ''' </summary>
-    Private Sub subinc_chi_edu_mid_school_val2_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub subinc_chi_edu_mid_school_val2_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles subinc_chi_edu_mid_school_val2.Validated
 
         Me.Eme_chi_edu_tbl4_2BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)

@@ -13,7 +13,7 @@ Partial Public Class Form1
     ''' Turns the entered private middle school cost for slot 7 into yearly base and inflated
     ''' values, stores them, then refreshes this child's totals and the whole plan.
     ''' </summary>
-    Private Sub chi_edu_mid_school_val7_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub chi_edu_mid_school_val7_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles chi_edu_mid_school_val7.Validated
         'バインディングソースの変更を確定
         Child_edu_tbl7BindingSource.EndEdit()
         '子供情報データを全取得。
@@ -192,7 +192,7 @@ Partial Public Class Form1
     ''' This is the same calculation for slot 8, using the tbl8 data and category 8. Any change to
     ''' one handler is needed in the other too.
     ''' </summary>
-    Private Sub chi_edu_mid_school_val8_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub chi_edu_mid_school_val8_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles chi_edu_mid_school_val8.Validated
         'バインディングソースの変更を確定
         Child_edu_tbl8BindingSource.EndEdit()
         '子供情報データを全取得。

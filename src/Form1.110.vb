@@ -15,7 +15,7 @@ Partial Public Class Form1
     ''' starts the overall recalculation. Every table read here must return a row, and both
     ''' selection boxes and the cost box must hold numbers, or indexing, CInt or CDbl throws.
     ''' </summary>
-    Private Sub subinc_chi_edu_mid_school_val3_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub subinc_chi_edu_mid_school_val3_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles subinc_chi_edu_mid_school_val3.Validated
         ' The pending edit is committed and saved before anything is re-read, so every query below
         ' sees the current data.
         Eme_chi_edu_tbl4_3BindingSource.EndEdit()
@@ -203,7 +203,7 @@ Partial Public Class Form1
     ''' This handler repeats the third-child steps using the fourth child's row and box. Keep the
     ''' two formulas in step when either changes.
     ''' </summary>
-    Private Sub subinc_chi_edu_mid_school_val4_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub subinc_chi_edu_mid_school_val4_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles subinc_chi_edu_mid_school_val4.Validated
 
         Eme_chi_edu_tbl4_4BindingSource.EndEdit()
         TableAdapterManager.UpdateAll(Me.MoneyDataSet)

@@ -15,7 +15,7 @@ Partial Public Class Form1
     ''' inflates each year, stores the values and totals, and then refreshes the overall education
     ''' summary. Every query is keyed by plan_sel_family_no and sel_fami_pat_no.
     ''' </summary>
-    Private Sub subinc_chi_edu_mid_school_val5_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub subinc_chi_edu_mid_school_val5_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles subinc_chi_edu_mid_school_val5.Validated
 
         ' Pending edits must be committed and saved before the rows are re-read below. Otherwise
         ' GetData returns the old amount.
@@ -224,7 +224,7 @@ Partial Public Class Form1
     ''' Same steps as the val5 handler, but for the tbl4_6 record, the
     ''' subinc_chi_edu_mid_school_val6 amount and the *_label6 outputs.
     ''' </summary>
-    Private Sub subinc_chi_edu_mid_school_val6_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub subinc_chi_edu_mid_school_val6_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles subinc_chi_edu_mid_school_val6.Validated
 
         ' As in the val5 handler, the edit must be committed and saved before the re-read.
         Me.Eme_chi_edu_tbl4_6BindingSource.EndEdit()

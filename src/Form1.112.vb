@@ -15,7 +15,7 @@ Partial Public Class Form1
     ''' per-year and inflated amounts, then refreshes the education totals. Because it runs on
     ''' Validated, the entry has already passed validation.
     ''' </summary>
-    Private Sub subinc_chi_edu_mid_school_val7_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub subinc_chi_edu_mid_school_val7_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles subinc_chi_edu_mid_school_val7.Validated
 
         ' EndEdit and UpdateAll must run first. The rows read below come from the database, so
         ' without the save they would still hold the previous total.
@@ -185,7 +185,7 @@ Partial Public Class Form1
     ''' val8, writing label8 and reading totals with 8 instead of 7. A change to either handler
     ''' needs the same change in the other.
     ''' </summary>
-    Private Sub subinc_chi_edu_mid_school_val8_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub subinc_chi_edu_mid_school_val8_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles subinc_chi_edu_mid_school_val8.Validated
         ' The save must come before the reload, or the old total would be split.
         Me.Eme_chi_edu_tbl4_8BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)

@@ -9,7 +9,7 @@ Partial Public Class Form1
     ''' each amount by the education rate, stores them with the recomputed totals and then refreshes
     ''' the totals through cals.
     ''' </summary>
-    Private Sub subinc_chi_edu_high_school_val2_Validated(sender As Object, e As EventArgs)
+    Private Sub subinc_chi_edu_high_school_val2_Validated(sender As Object, e As EventArgs) Handles subinc_chi_edu_high_school_val2.Validated
         ' The edit is committed and written to the database first, because every figure below is
         ' read back with GetData and would otherwise be the old value.
         Eme_chi_edu_tbl4_2BindingSource.EndEdit()
@@ -185,7 +185,7 @@ Partial Public Class Form1
     ''' This mirrors the val2 handler but uses tbl4_3, GetData(…, 3, 4) and the "3" labels. Any
     ''' change to one handler must be made in the other.
     ''' </summary>
-    Private Sub subinc_chi_edu_high_school_val3_Validated(sender As Object, e As EventArgs)
+    Private Sub subinc_chi_edu_high_school_val3_Validated(sender As Object, e As EventArgs) Handles subinc_chi_edu_high_school_val3.Validated
         Eme_chi_edu_tbl4_3BindingSource.EndEdit()
         TableAdapterManager.UpdateAll(MoneyDataSet)
 

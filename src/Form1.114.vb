@@ -15,7 +15,7 @@ Partial Public Class Form1
     ''' refreshes the child's totals and the overall plan. The child-5 handler below repeats every
     ''' step for its own table, box and labels; keep the two in step.
     ''' </summary>
-    Private Sub subinc_chi_edu_high_school_val4_Validated(sender As Object, e As EventArgs)
+    Private Sub subinc_chi_edu_high_school_val4_Validated(sender As Object, e As EventArgs) Handles subinc_chi_edu_high_school_val4.Validated
 
         ' Commit and save the typed total first. The queries below read the database, not the
         ' bound row, so without this they would see the old value.
@@ -240,7 +240,7 @@ Partial Public Class Form1
     ''' Same steps as the child-4 handler above, using child 5's table, box and labels, and passing
     ''' 5 instead of 4 as the first number to the totals query.
     ''' </summary>
-    Private Sub subinc_chi_edu_high_school_val5_Validated(sender As Object, e As EventArgs)
+    Private Sub subinc_chi_edu_high_school_val5_Validated(sender As Object, e As EventArgs) Handles subinc_chi_edu_high_school_val5.Validated
         ' Save before re-reading, for the same reason as in the child-4 handler.
         Me.Eme_chi_edu_tbl4_5BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)

@@ -12,7 +12,7 @@ Partial Public Class Form1
     ''' education inflation, stores the results, refreshes the total labels and recalculates the
     ''' plan.
     ''' </summary>
-    Private Sub subinc_chi_edu_high_school_val6_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub subinc_chi_edu_high_school_val6_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles subinc_chi_edu_high_school_val6.Validated
         ' The pending edit is pushed into the dataset and written to the database first, so the
         ' rows read back below include it.
         Me.Eme_chi_edu_tbl4_6BindingSource.EndEdit()
@@ -194,7 +194,7 @@ Partial Public Class Form1
     ''' Same steps as the handler above, for the other entry box. It reads tbl4_7 and queries the
     ''' totals with 7 instead of 6.
     ''' </summary>
-    Private Sub subinc_chi_edu_high_school_val7_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub subinc_chi_edu_high_school_val7_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles subinc_chi_edu_high_school_val7.Validated
         ' The edit is saved first so the rows read back below include it.
         Me.Eme_chi_edu_tbl4_7BindingSource.EndEdit()
 

@@ -8,7 +8,7 @@ Partial Public Class Form1
     ''' Saves the edited cost, then spreads it over the high-school years with education inflation,
     ''' stores the yearly and total amounts and starts the overall child-education recalculation.
     ''' </summary>
-    Private Sub subinc_chi_edu_high_school_val8_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub subinc_chi_edu_high_school_val8_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles subinc_chi_edu_high_school_val8.Validated
         ' The edit is committed and saved before the rows are read back, so the reads below see
         ' the new cost.
         Me.Eme_chi_edu_tbl4_8BindingSource.EndEdit()

@@ -8,7 +8,7 @@ Partial Public Class Form1
     ''' yearly amounts, applies the yearly rise, saves the yearly figures and totals, then refreshes
     ''' the plan.
     ''' </summary>
-    Private Sub subinc_chi_edu_college_school_val2_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub subinc_chi_edu_college_school_val2_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles subinc_chi_edu_college_school_val2.Validated
         Dim co_1 As Double
         Dim co_2 As Double
         Dim sum As Double

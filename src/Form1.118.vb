@@ -3,7 +3,7 @@ Partial Public Class Form1
 
     Friend WithEvents subinc_chi_edu_college_school_val3 As System.Windows.Forms.TextBox
 
-    Private Sub subinc_chi_edu_college_school_val3_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub subinc_chi_edu_college_school_val3_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles subinc_chi_edu_college_school_val3.Validated
 
         ' Commit the pending edit and save first, so the reads below see the amount just typed
         ' into the text box.

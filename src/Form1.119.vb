@@ -8,7 +8,7 @@ Partial Public Class Form1
     ''' amount over the study years, grows each year by the education rate, saves the results, shows
     ''' the totals and then refreshes the household plan.
     ''' </summary>
-    Private Sub subinc_chi_edu_college_school_val4_Validated(sender As Object, e As EventArgs)
+    Private Sub subinc_chi_edu_college_school_val4_Validated(sender As Object, e As EventArgs) Handles subinc_chi_edu_college_school_val4.Validated
         ' Commit the bound edit and write it to the database first, so the reads below see the
         ' newly entered amount rather than the stored one.
         Eme_chi_edu_tbl4_4BindingSource.EndEdit()

@@ -4,7 +4,7 @@ Partial Public Class Form1
     Friend WithEvents chi_edu_high_school_val2 As System.Windows.Forms.TextBox
     Friend WithEvents chi_edu_high_school_val3 As System.Windows.Forms.TextBox
 
-    Private Sub chi_edu_high_school_val2_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub chi_edu_high_school_val2_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles chi_edu_high_school_val2.Validated
         ' Commits the edit into the dataset and saves it before anything is read back, so the rows
         ' reloaded below carry the new entry. The save happens even when no master row matches and
         ' nothing else is recalculated.
@@ -142,7 +142,7 @@ Partial Public Class Form1
     ''' Mirrors the handler above, using the val3 controls, child_edu_tbl3 and 3 in the total query.
     ''' A change to one handler needs the same change in the other.
     ''' </summary>
-    Private Sub chi_edu_high_school_val3_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub chi_edu_high_school_val3_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles chi_edu_high_school_val3.Validated
         Child_edu_tbl3BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(MoneyDataSet)
         Dim temp1_dt As MoneyDataSet.child_edu_tbl3DataTable = Child_edu_tbl3TableAdapter.GetData(plan_sel_family_no.Text, sel_fami_pat_no.Text)

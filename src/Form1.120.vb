@@ -7,7 +7,7 @@ Partial Public Class Form1
     ''' The entry is saved first because every table below is read back from the database, not from
     ''' the bound DataSet.
     ''' </summary>
-    Private Sub subinc_chi_edu_college_school_val5_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub subinc_chi_edu_college_school_val5_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles subinc_chi_edu_college_school_val5.Validated
         Me.Eme_chi_edu_tbl4_5BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
 

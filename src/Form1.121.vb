@@ -7,7 +7,7 @@ Partial Public Class Form1
     ''' Saves the edited university total, then splits it into yearly amounts with and without
     ''' inflation, stores them and refreshes the education summary.
     ''' </summary>
-    Private Sub subinc_chi_edu_college_school_val6_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub subinc_chi_edu_college_school_val6_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles subinc_chi_edu_college_school_val6.Validated
         ' EndEdit must come first so the typed value is in the dataset before UpdateAll writes it.
         ' The rows below are then reread from the database.
         Me.Eme_chi_edu_tbl4_6BindingSource.EndEdit()

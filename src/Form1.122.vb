@@ -3,7 +3,7 @@ Partial Public Class Form1
 
     Friend WithEvents subinc_chi_edu_college_school_val7 As System.Windows.Forms.TextBox
 
-    Private Sub subinc_chi_edu_college_school_val7_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub subinc_chi_edu_college_school_val7_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles subinc_chi_edu_college_school_val7.Validated
         ' The edited amount is committed and saved first, because dvi below is read back from the
         ' database, not from the bound row.
         Me.Eme_chi_edu_tbl4_7BindingSource.EndEdit()

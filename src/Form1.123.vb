@@ -1,7 +1,7 @@
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Private Sub subinc_chi_edu_college_school_val8_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub subinc_chi_edu_college_school_val8_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles subinc_chi_edu_college_school_val8.Validated
         ' Pending edits are committed and saved first, so the reads below see the value just
         ' entered.
         Me.Eme_chi_edu_tbl4_8BindingSource.EndEdit()
@@ -341,7 +341,7 @@ Lineend:
             Me.cals.subinc_chi_edu_all_cal(Me)
         End If
     End Sub
-    Private Sub subinc_child_mar_datalist_CellBeginEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellCancelEventArgs)
+    Private Sub subinc_child_mar_datalist_CellBeginEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellCancelEventArgs) Handles subinc_child_mar_datalist.CellBeginEdit
         ' Once the grid holds 7 or more rows, edits at row index 6 or beyond are cancelled. This
         ' keeps the six entries the message states.
         If Me.subinc_child_mar_datalist.RowCount >= 7 And e.RowIndex >= 6 Then
@@ -402,7 +402,7 @@ Lineend:
         End If
     End Sub
     Private Sub subinc_child_mar_datalist_DefaultValuesNeeded(ByVal sender As Object, _
-       ByVal e As System.Windows.Forms.DataGridViewRowEventArgs)
+       ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles subinc_child_mar_datalist.DefaultValuesNeeded
         ' New rows carry this plan's keys and emergency_pat_no 4. This is the same value used at
         ' 321, so that they save and total under this pattern.
         e.Row.Cells("subincchildmar_family_no_colum").Value = Me.plan_sel_family_no.Text
@@ -412,7 +412,7 @@ Lineend:
 
     Private Sub subinc_child_mar_datalist_CellEnter( _
       ByVal sender As Object, ByVal e As _
-      System.Windows.Forms.DataGridViewCellEventArgs)
+      System.Windows.Forms.DataGridViewCellEventArgs) Handles subinc_child_mar_datalist.CellEnter
         Dim rset_cols() As Integer = {1, 2, 3}
         obj.RSet(subinc_child_mar_datalist, rset_cols)
         ' The IME is on for column 0 and off for columns 1 to 3, which take numbers.

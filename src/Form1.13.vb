@@ -15,7 +15,7 @@ Partial Public Class Form1
     ''' Handles an edit of the fourth child's high-school cost. It ends the binding edit and saves
     ''' the whole dataset first, so the rows read back below already hold the new value.
     ''' </summary>
-    Private Sub chi_edu_high_school_val4_Validated(sender As Object, e As EventArgs)
+    Private Sub chi_edu_high_school_val4_Validated(sender As Object, e As EventArgs) Handles chi_edu_high_school_val4.Validated
         Child_edu_tbl4BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
 
@@ -284,7 +284,7 @@ Partial Public Class Form1
     ''' This mirrors the fourth-child handler, using tbl5, val5, the label5 controls and child
     ''' number 5. Keep the two handlers in step.
     ''' </summary>
-    Private Sub chi_edu_high_school_val5_Validated(sender As Object, e As EventArgs)
+    Private Sub chi_edu_high_school_val5_Validated(sender As Object, e As EventArgs) Handles chi_edu_high_school_val5.Validated
         Child_edu_tbl5BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
 

@@ -10,7 +10,7 @@ Partial Public Class Form1
     ''' refreshes the child's totals and runs chi_edu_all_cal. tb6, fam_pat, inc and fam_stru must
     ''' each return a row, or the (0) index throws.
     ''' </summary>
-    Private Sub chi_edu_high_school_val6_Validated(sender As Object, e As System.EventArgs)
+    Private Sub chi_edu_high_school_val6_Validated(sender As Object, e As System.EventArgs) Handles chi_edu_high_school_val6.Validated
 
         ' Commit the typed value to the database first, so the GetData calls below read the new
         ' cost and not the old one.
@@ -179,7 +179,7 @@ Partial Public Class Form1
     ''' Same steps as the slot 6 handler, using the slot 7 table, text box, labels and slot number.
     ''' Keep the two in step.
     ''' </summary>
-    Private Sub chi_edu_high_school_val7_Validated(sender As Object, e As System.EventArgs)
+    Private Sub chi_edu_high_school_val7_Validated(sender As Object, e As System.EventArgs) Handles chi_edu_high_school_val7.Validated
 
         ' Commit first, so the GetData calls below read the new cost.
         Me.Child_edu_tbl7BindingSource.EndEdit()

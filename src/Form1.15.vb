@@ -3,7 +3,7 @@ Partial Public Class Form1
 
     Friend WithEvents chi_edu_high_school_val8 As System.Windows.Forms.TextBox
 
-    Private Sub chi_edu_high_school_val8_Validated(sender As Object, e As System.EventArgs)
+    Private Sub chi_edu_high_school_val8_Validated(sender As Object, e As System.EventArgs) Handles chi_edu_high_school_val8.Validated
 
         ' The edited amount has to reach the database before the rows below are read back, or the
         ' split would use the old value.

@@ -6,7 +6,7 @@ Partial Public Class Form1
 
     Friend WithEvents chi_edu_college_school_val2 As System.Windows.Forms.TextBox
 
-    Private Sub chi_edu_college_school_val2_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub chi_edu_college_school_val2_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles chi_edu_college_school_val2.Validated
         ' EndEdit must come first so the edited total is in the dataset when UpdateAll writes it.
         Child_edu_tbl2BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)

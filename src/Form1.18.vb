@@ -8,7 +8,7 @@ Partial Public Class Form1
     ''' it into six yearly university amounts with and without education inflation, stores them, and
     ''' shows the child's totals.
     ''' </summary>
-    Private Sub chi_edu_college_school_val4_Validated(sender As Object, e As EventArgs)
+    Private Sub chi_edu_college_school_val4_Validated(sender As Object, e As EventArgs) Handles chi_edu_college_school_val4.Validated
 
         ' The edit is committed and saved before the reload, so that the child row read back
         ' includes the new cost.

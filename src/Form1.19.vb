@@ -4,7 +4,7 @@ Partial Public Class Form1
 
     Friend WithEvents chi_edu_college_school_val5 As System.Windows.Forms.TextBox
 
-    Private Sub chi_edu_college_school_val5_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub chi_edu_college_school_val5_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles chi_edu_college_school_val5.Validated
         ' Commits the edited total to the database before the rows below are re-read, so the reads
         ' see the saved state.
         Me.Child_edu_tbl5BindingSource.EndEdit()

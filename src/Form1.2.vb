@@ -7,7 +7,7 @@ Partial Public Class Form1
 
     Friend WithEvents chi_edu_college_school_val1 As System.Windows.Forms.TextBox
 
-    Private Sub chi_edu_college_school_val1_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub chi_edu_college_school_val1_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles chi_edu_college_school_val1.Validated
 
         ' The pending edit is committed and written to the database before the reads below, so the
         ' rows read back reflect it.
@@ -368,7 +368,7 @@ Partial Public Class Form1
     ''' when no new process is started. A missing file raises Win32Exception, which the Catch here
     ''' does not handle.
     ''' </summary>
-    Private Sub chi_edu_school_test_val_btn2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub chi_edu_school_test_val_btn2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chi_edu_school_test_val_btn2.Click
         Dim processpsinfo As New ProcessStartInfo()
         Dim process As New Process()
         Dim proocesuri As New ArrayList()
@@ -397,7 +397,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Same behaviour as chi_edu_school_test_val_btn2_Click.
     ''' </summary>
-    Private Sub chi_edu_school_test_val_btn3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub chi_edu_school_test_val_btn3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chi_edu_school_test_val_btn3.Click
         Dim processpsinfo As New ProcessStartInfo()
         Dim process As New Process()
         Dim proocesuri As New ArrayList()
@@ -426,7 +426,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Same behaviour as chi_edu_school_test_val_btn2_Click.
     ''' </summary>
-    Private Sub chi_edu_school_test_val_btn4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub chi_edu_school_test_val_btn4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chi_edu_school_test_val_btn4.Click
         Dim processpsinfo As New ProcessStartInfo()
         Dim process As New Process()
         Dim proocesuri As New ArrayList()
@@ -455,7 +455,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Same behaviour as chi_edu_school_test_val_btn2_Click.
     ''' </summary>
-    Private Sub chi_edu_school_test_val_btn5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub chi_edu_school_test_val_btn5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chi_edu_school_test_val_btn5.Click
         Dim processpsinfo As New ProcessStartInfo()
         Dim process As New Process()
         Dim proocesuri As New ArrayList()
@@ -484,7 +484,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Same behaviour as chi_edu_school_test_val_btn2_Click.
     ''' </summary>
-    Private Sub chi_edu_school_test_val_btn6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub chi_edu_school_test_val_btn6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chi_edu_school_test_val_btn6.Click
         Dim processpsinfo As New ProcessStartInfo()
         Dim process As New Process()
         Dim proocesuri As New ArrayList()
@@ -513,7 +513,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Same behaviour as chi_edu_school_test_val_btn2_Click.
     ''' </summary>
-    Private Sub chi_edu_school_test_val_btn7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub chi_edu_school_test_val_btn7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chi_edu_school_test_val_btn7.Click
         Dim processpsinfo As New ProcessStartInfo()
         Dim process As New Process()
         Dim proocesuri As New ArrayList()
@@ -542,7 +542,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Same behaviour as chi_edu_school_test_val_btn2_Click.
     ''' </summary>
-    Private Sub chi_edu_school_test_val_btn8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub chi_edu_school_test_val_btn8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chi_edu_school_test_val_btn8.Click
         Dim processpsinfo As New ProcessStartInfo()
         Dim process As New Process()
         Dim proocesuri As New ArrayList()
@@ -573,7 +573,7 @@ Partial Public Class Form1
     ''' opens. They are filled before the modal dialog appears. edu_type receives the number 2,
     ''' converted to text.
     ''' </summary>
-    Private Sub chi_edu_college_val_det_btn2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub chi_edu_college_val_det_btn2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chi_edu_college_val_det_btn2.Click
         Form6.family_no_text.Text = plan_sel_family_no.Text
         Form6.fami_pat_no_text.Text = sel_fami_pat_no.Text
         Form6.edu_type.Text = 2

@@ -8,7 +8,7 @@ Partial Public Class Form1
     ''' the education rate, stores both sets and the totals, then refreshes the family summary. Any
     ''' row lookup that comes back empty throws on Item(0).
     ''' </summary>
-    Private Sub chi_edu_college_school_val7_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub chi_edu_college_school_val7_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles chi_edu_college_school_val7.Validated
         ' EndEdit must run before UpdateAll, or the value just typed is not yet in the dataset and
         ' the old cost is saved and read back.
         Me.Child_edu_tbl7BindingSource.EndEdit()

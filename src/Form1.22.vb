@@ -7,7 +7,7 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
 
-    Private Sub eme_loan_datalist_CellValidating(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellValidatingEventArgs)
+    Private Sub eme_loan_datalist_CellValidating(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellValidatingEventArgs) Handles eme_loan_datalist.CellValidating
         Dim dgv As DataGridView = DirectCast(sender, DataGridView)
 
 
@@ -58,7 +58,7 @@ Partial Public Class Form1
         End Select
     End Sub
 
-    Private Sub eme_life_ins_datalist_CellBeginEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellCancelEventArgs)
+    Private Sub eme_life_ins_datalist_CellBeginEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellCancelEventArgs) Handles eme_life_ins_datalist.CellBeginEdit
         ' Once the grid holds 16 or more rows, editing is refused from row index 15 on, which
         ' keeps the list to 15 entries (indexes 0 to 14).
         If eme_life_ins_datalist.RowCount >= 16 And e.RowIndex >= 15 Then
@@ -159,14 +159,14 @@ dgv.Columns(e.ColumnIndex).Name = "emelifeins_spoincapselmno_colum" Then
         End If
     End Sub
 
-    Private Sub eme_life_ins_datalist_DefaultValuesNeeded(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs)
+    Private Sub eme_life_ins_datalist_DefaultValuesNeeded(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles eme_life_ins_datalist.DefaultValuesNeeded
         ' New rows take the selected family and pattern numbers, so they are saved under the plan
         ' being edited.
         e.Row.Cells("emelifeins_family_no_colum").Value = plan_sel_family_no.Text
         e.Row.Cells("emelifeins_fami_pat_no_colum").Value = sel_fami_pat_no.Text
     End Sub
 
-    Private Sub eme_life_ins_datalist_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub eme_life_ins_datalist_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles eme_life_ins_datalist.CellEnter
         Dim iMode() As Integer = {7, 9, 10}
 
         obj.RSet(eme_life_ins_datalist, iMode)
@@ -206,7 +206,7 @@ dgv.Columns(e.ColumnIndex).Name = "emelifeins_spoincapselmno_colum" Then
         End Select
     End Sub
 
-    Private Sub eme_life_ins_datalist_CellValidating(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellValidatingEventArgs)
+    Private Sub eme_life_ins_datalist_CellValidating(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellValidatingEventArgs) Handles eme_life_ins_datalist.CellValidating
         Dim dgv As DataGridView = DirectCast(sender, DataGridView)
         If dgv.Columns(e.ColumnIndex).Name = "emelifeins_licompanymno_colum" AndAlso _
       TypeOf dgv.Columns(e.ColumnIndex) Is DataGridViewComboBoxColumn Then
@@ -250,7 +250,7 @@ dgv.Columns(e.ColumnIndex).Name = "emelifeins_spoincapselmno_colum" Then
             Case 14
         End Select
     End Sub
-    Private Sub eme_damage_ins_datalist_CellBeginEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellCancelEventArgs)
+    Private Sub eme_damage_ins_datalist_CellBeginEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellCancelEventArgs) Handles eme_damage_ins_datalist.CellBeginEdit
         ' Same 15-entry cap as the life insurance grid.
         If eme_damage_ins_datalist.RowCount >= 16 And e.RowIndex >= 15 Then
             System.Windows.Forms.MessageBox.Show("もしもの時の損害保険情報は15件までしか登録できません。")

@@ -21,12 +21,12 @@ Partial Public Class Form1
     ''' The two text boxes are read when the new row is created, so changing the selection later
     ''' does not update rows already added.
     ''' </summary>
-    Private Sub eme_damage_ins_datalist_DefaultValuesNeeded(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs)
+    Private Sub eme_damage_ins_datalist_DefaultValuesNeeded(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles eme_damage_ins_datalist.DefaultValuesNeeded
         e.Row.Cells("emedamageins_family_no_colum").Value = plan_sel_family_no.Text
         e.Row.Cells("emedamageins_fami_pat_no_colum").Value = sel_fami_pat_no.Text
     End Sub
 
-    Private Sub eme_damage_ins_datalist_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub eme_damage_ins_datalist_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles eme_damage_ins_datalist.CellEnter
 
         Dim RT_Items() As Integer = {6, 9, 10}
         obj.RSet(eme_damage_ins_datalist, RT_Items)
@@ -66,7 +66,7 @@ Partial Public Class Form1
         End Select
     End Sub
 
-    Private Sub eme_damage_ins_datalist_CellValidating(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellValidatingEventArgs)
+    Private Sub eme_damage_ins_datalist_CellValidating(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellValidatingEventArgs) Handles eme_damage_ins_datalist.CellValidating
 
         Dim dvg As DataGridView = CType(sender, DataGridView)
 

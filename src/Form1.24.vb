@@ -492,7 +492,7 @@ Partial Public Class Form1
     ''' Columns 0 to 2 can be edited only in the first row. When that row's column 0 holds "現在のまま",
     ''' columns 1 and 2 are locked there as well. An empty first choice is set to "現在のまま".
     ''' </summary>
-    Private Sub maineme_house_datalist_CellBeginEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellCancelEventArgs)
+    Private Sub maineme_house_datalist_CellBeginEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellCancelEventArgs) Handles maineme_house_datalist.CellBeginEdit
         Dim DataGridView As DataGridView = CType(sender, DataGridView)
         If Not IsDBNull(DataGridView.Item(0, 0).Value) Then
             If ((e.ColumnIndex = 0 Or e.ColumnIndex = 2 Or e.ColumnIndex = 1) And e.RowIndex <> 0) Or (DataGridView.Item(0, 0).Value = "現在のまま" And (e.ColumnIndex = 2 Or e.ColumnIndex = 1)) Then
@@ -516,14 +516,14 @@ Partial Public Class Form1
     ''' New rows take the selected family and pattern numbers and emergency_pat_no 1, so they match
     ''' the filter that Fill reloads by.
     ''' </summary>
-    Private Sub maineme_house_datalist_DefaultValuesNeeded(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs)
+    Private Sub maineme_house_datalist_DefaultValuesNeeded(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles maineme_house_datalist.DefaultValuesNeeded
         e.Row.Cells("mainemehouse_family_no_colum").Value = Me.plan_sel_family_no.Text
         e.Row.Cells("mainemehouse_fami_pat_no_colum").Value = Me.sel_fami_pat_no.Text
         e.Row.Cells("mainemehouse_emergency_pat_no_colum").Value = 1
     End Sub
 
 
-    Private Sub maineme_house_datalist_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub maineme_house_datalist_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles maineme_house_datalist.CellEnter
 
         'コントロールのIME設定を行う
         Dim cols() As Integer = {1, 2, 3, 6, 10, 11, 13, 14, 16, 17, 18, 19, 20, 21}

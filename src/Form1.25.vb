@@ -1,7 +1,7 @@
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Private Sub maineme_house_datalist_CellValidating(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellValidatingEventArgs)
+    Private Sub maineme_house_datalist_CellValidating(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellValidatingEventArgs) Handles maineme_house_datalist.CellValidating
         '保有不動産情報入力のセル値入力確認
         Dim dgv As DataGridView = CType(sender, DataGridView)
 
@@ -52,7 +52,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub maineme_durable_goods_datalist_CellBeginEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellCancelEventArgs)
+    Private Sub maineme_durable_goods_datalist_CellBeginEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellCancelEventArgs) Handles maineme_durable_goods_datalist.CellBeginEdit
         ' Blocks editing from row index 10 on once the grid holds 11 rows, so only rows 0 to 9 can
         ' be filled.
         If maineme_durable_goods_datalist.RowCount >= 11 And e.RowIndex >= 10 Then
@@ -176,7 +176,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub maineme_durable_goods_datalist_DefaultValuesNeeded(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs)
+    Private Sub maineme_durable_goods_datalist_DefaultValuesNeeded(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles maineme_durable_goods_datalist.DefaultValuesNeeded
         With e.Row
             ' New rows get the selected family and pattern keys so they are saved under the
             ' current plan.
@@ -187,7 +187,7 @@ Partial Public Class Form1
         End With
     End Sub
 
-    Private Sub maineme_durable_goods_datalist_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub maineme_durable_goods_datalist_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles maineme_durable_goods_datalist.CellEnter
         Call obj.RSet(maineme_durable_goods_datalist, {1, 2, 3, 4, 5})
         Select Case e.ColumnIndex
             Case 0
@@ -207,7 +207,7 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub maineme_durable_goods_datalist_CellValidating(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellValidatingEventArgs)
+    Private Sub maineme_durable_goods_datalist_CellValidating(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellValidatingEventArgs) Handles maineme_durable_goods_datalist.CellValidating
         '耐久消費財情報入力のセル値入力確認
         Dim dgv As DataGridView = CType(sender, DataGridView)
 
@@ -239,7 +239,7 @@ Partial Public Class Form1
 
     End Sub 'CellValidating
 
-    Private Sub maineme_leisure_datalist_CellBeginEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellCancelEventArgs)
+    Private Sub maineme_leisure_datalist_CellBeginEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellCancelEventArgs) Handles maineme_leisure_datalist.CellBeginEdit
         ' Same cap for leisure funds: only rows 0 to 7 can be edited.
         If maineme_leisure_datalist.RowCount >= 9 And e.RowIndex >= 8 Then
             MessageBox.Show("本人万が一の場合のレジャー資金情報は8件までしか登録できません。")

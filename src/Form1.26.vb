@@ -253,7 +253,7 @@ Partial Public Class Form1
         End Select
     End Sub
 
-    Private Sub maineme_durable_goods_chg_combo_Leave(sender As Object, e As System.EventArgs)
+    Private Sub maineme_durable_goods_chg_combo_Leave(sender As Object, e As System.EventArgs) Handles maineme_durable_goods_chg_combo.Leave
         ' Validate pushes the control's pending value into its binding before EndEdit commits it
         ' and UpdateAll writes it.
         Me.Validate()
@@ -261,31 +261,31 @@ Partial Public Class Form1
         TableAdapterManager.UpdateAll(MoneyDataSet)
     End Sub
 
-    Private Sub maineme_durable_goods_chg_Leave(sender As Object, e As System.EventArgs)
+    Private Sub maineme_durable_goods_chg_Leave(sender As Object, e As System.EventArgs) Handles maineme_durable_goods_chg.Leave
         Me.Validate()
         EmergencypattblBindingSource.EndEdit()
         TableAdapterManager.UpdateAll(MoneyDataSet)
     End Sub
 
-    Private Sub maineme_leisure_chg_combo_Leave(sender As Object, e As System.EventArgs)
+    Private Sub maineme_leisure_chg_combo_Leave(sender As Object, e As System.EventArgs) Handles maineme_leisure_chg_combo.Leave
         Me.Validate()
         EmergencypattblBindingSource.EndEdit()
         TableAdapterManager.UpdateAll(MoneyDataSet)
     End Sub
 
-    Private Sub maineme_leisure_chg_Leave(sender As Object, e As System.EventArgs)
+    Private Sub maineme_leisure_chg_Leave(sender As Object, e As System.EventArgs) Handles maineme_leisure_chg.Leave
         Me.Validate()
         EmergencypattblBindingSource.EndEdit()
         TableAdapterManager.UpdateAll(MoneyDataSet)
     End Sub
 
-    Private Sub maineme_second_life_chg_Leave(sender As Object, e As System.EventArgs)
+    Private Sub maineme_second_life_chg_Leave(sender As Object, e As System.EventArgs) Handles maineme_second_life_chg.Leave
         Me.Validate()
         EmergencypattblBindingSource.EndEdit()
         TableAdapterManager.UpdateAll(MoneyDataSet)
     End Sub
 
-    Private Sub maineme_second_life_chg_combo_Leave(sender As Object, e As System.EventArgs)
+    Private Sub maineme_second_life_chg_combo_Leave(sender As Object, e As System.EventArgs) Handles maineme_second_life_chg_combo.Leave
         Me.Validate()
         EmergencypattblBindingSource.EndEdit()
         TableAdapterManager.UpdateAll(MoneyDataSet)
@@ -384,37 +384,37 @@ Partial Public Class Form1
         TableAdapterManager.UpdateAll(MoneyDataSet)
     End Sub
 
-    Private Sub maineme_chi_edu_kind_school_mno1_Leave(sender As Object, e As System.EventArgs)
+    Private Sub maineme_chi_edu_kind_school_mno1_Leave(sender As Object, e As System.EventArgs) Handles maineme_chi_edu_kind_school_mno1.Leave
         Me.Validate()
         Eme_chi_edu_tbl1_1BindingSource.EndEdit()
         TableAdapterManager.UpdateAll(MoneyDataSet)
     End Sub
 
-    Private Sub maineme_chi_edu_ele_school_mno1_Leave(sender As Object, e As System.EventArgs)
+    Private Sub maineme_chi_edu_ele_school_mno1_Leave(sender As Object, e As System.EventArgs) Handles maineme_chi_edu_ele_school_mno1.Leave
         Me.Validate()
         Eme_chi_edu_tbl1_1BindingSource.EndEdit()
         TableAdapterManager.UpdateAll(MoneyDataSet)
     End Sub
 
-    Private Sub maineme_chi_edu_mid_school_mno1_Leave(sender As Object, e As System.EventArgs)
+    Private Sub maineme_chi_edu_mid_school_mno1_Leave(sender As Object, e As System.EventArgs) Handles maineme_chi_edu_mid_school_mno1.Leave
         Me.Validate()
         Eme_chi_edu_tbl1_1BindingSource.EndEdit()
         TableAdapterManager.UpdateAll(MoneyDataSet)
     End Sub
 
-    Private Sub maineme_chi_edu_high_school_mno1_Leave(sender As Object, e As System.EventArgs)
+    Private Sub maineme_chi_edu_high_school_mno1_Leave(sender As Object, e As System.EventArgs) Handles maineme_chi_edu_high_school_mno1.Leave
         Me.Validate()
         Eme_chi_edu_tbl1_1BindingSource.EndEdit()
         TableAdapterManager.UpdateAll(MoneyDataSet)
     End Sub
 
-    Private Sub maineme_chi_edu_college_mno1_Leave(sender As Object, e As System.EventArgs)
+    Private Sub maineme_chi_edu_college_mno1_Leave(sender As Object, e As System.EventArgs) Handles maineme_chi_edu_college_mno1.Leave
         Me.Validate()
         Eme_chi_edu_tbl1_1BindingSource.EndEdit()
         TableAdapterManager.UpdateAll(MoneyDataSet)
     End Sub
 
-    Private Sub maineme_chi_edu_study_mno1_Leave(sender As Object, e As System.EventArgs)
+    Private Sub maineme_chi_edu_study_mno1_Leave(sender As Object, e As System.EventArgs) Handles maineme_chi_edu_study_mno1.Leave
         Me.Validate()
         Eme_chi_edu_tbl1_1BindingSource.EndEdit()
         TableAdapterManager.UpdateAll(MoneyDataSet)

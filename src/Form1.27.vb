@@ -8,7 +8,7 @@ Partial Public Class Form1
     Friend WithEvents Eme_chi_edu_tbl1_1TableAdapter As MONEY_BALANCE_PLANNING.moneyDataSetTableAdapters.eme_chi_edu_tbl1_1TableAdapter
     Friend WithEvents maineme_chi_edu_all_upval_label1 As System.Windows.Forms.Label
 
-    Private Sub maineme_chi_edu_area_mno1_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub maineme_chi_edu_area_mno1_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles maineme_chi_edu_area_mno1.Leave
         ' Validate pushes the focused control's pending value into its binding. EndEdit then
         ' commits the row to the dataset before UpdateAll writes it, so the order matters.
         Me.Validate()
@@ -17,7 +17,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub maineme_chi_edu_kind_school_val1_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maineme_chi_edu_kind_school_val1_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles maineme_chi_edu_kind_school_val1.Validated
 
     End Sub
 
@@ -25,7 +25,7 @@ Partial Public Class Form1
     ''' Recomputes one child's six elementary-year amounts, both plain and inflated, from the
     ''' entered total. It then refreshes the education totals and the overall plan.
     ''' </summary>
-    Private Sub maineme_chi_edu_ele_school_val1_Validated(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub maineme_chi_edu_ele_school_val1_Validated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles maineme_chi_edu_ele_school_val1.Validated
         ' Every lookup below reads row 0. The family and pattern boxes must hold integers, and
         ' each table must return a row for them, or this handler throws.
         Dim eme_chi_edu_tbl1_1DataTable As MoneyDataSet.eme_chi_edu_tbl1_1DataTable = Me.Eme_chi_edu_tbl1_1TableAdapter.GetData(CInt(Me.plan_sel_family_no.Text), CInt(Me.sel_fami_pat_no.Text))
@@ -279,7 +279,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Junior-high counterpart of the elementary handler, over three years.
     ''' </summary>
-    Private Sub maineme_chi_edu_mid_school_val1_Validated(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub maineme_chi_edu_mid_school_val1_Validated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles maineme_chi_edu_mid_school_val1.Validated
         ' Saves the edited row first, so the queries below read the stored values.
         Me.Eme_chi_edu_tbl1_1BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)

@@ -3,7 +3,7 @@ Partial Public Class Form1
 
     Friend WithEvents maineme_chi_edu_high_school_val1 As System.Windows.Forms.TextBox
 
-    Private Sub maineme_chi_edu_high_school_val1_Validated(sender As Object, e As System.EventArgs)
+    Private Sub maineme_chi_edu_high_school_val1_Validated(sender As Object, e As System.EventArgs) Handles maineme_chi_edu_high_school_val1.Validated
         ' The edited amount must be saved to the database before anything is read back, because
         ' the queries below read stored rows, not the bound controls.
         Me.Eme_chi_edu_tbl1_1BindingSource.EndEdit()

@@ -14,7 +14,7 @@ Partial Public Class Form1
     ''' and triggers the plan recalculation. Each Item(0) below needs its query to return at least
     ''' one row. The text must convert to Double or the conversion throws.
     ''' </summary>
-    Private Sub maineme_chi_edu_college_school_val1_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maineme_chi_edu_college_school_val1_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles maineme_chi_edu_college_school_val1.Validated
         ' EndEdit pushes the pending text box value into the bound row and UpdateAll writes it.
         ' This order lets the GetData calls below read the value just entered.
         Me.Eme_chi_edu_tbl1_1BindingSource.EndEdit()
@@ -357,7 +357,7 @@ Partial Public Class Form1
     ''' failure message. Only InvalidOperationException is caught; other exceptions from Start
     ''' propagate.
     ''' </summary>
-    Private Sub maineme_chi_edu_school_test_val_btn2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub maineme_chi_edu_school_test_val_btn2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles maineme_chi_edu_school_test_val_btn2.Click
         Dim pi As New System.Diagnostics.ProcessStartInfo()
         Dim pro As New System.Diagnostics.Process()
         Dim objSI As System.Collections.ArrayList = New System.Collections.ArrayList()
@@ -384,7 +384,7 @@ Partial Public Class Form1
     ''' Same steps and same file as the btn2 handler; the btn4 through btn8 handlers repeat them as
     ''' well.
     ''' </summary>
-    Private Sub maineme_chi_edu_school_test_val_btn3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub maineme_chi_edu_school_test_val_btn3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles maineme_chi_edu_school_test_val_btn3.Click
         Dim pi As New System.Diagnostics.ProcessStartInfo()
         Dim pro As New System.Diagnostics.Process()
         Dim objSI As System.Collections.ArrayList = New System.Collections.ArrayList()
@@ -406,7 +406,7 @@ Partial Public Class Form1
             MessageBox.Show(e1.Message, "エラー", MessageBoxButtons.OK)
         End Try
     End Sub
-    Private Sub maineme_chi_edu_school_test_val_btn4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub maineme_chi_edu_school_test_val_btn4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles maineme_chi_edu_school_test_val_btn4.Click
         Dim pi As New System.Diagnostics.ProcessStartInfo()
         Dim pro As New System.Diagnostics.Process()
         Dim objSI As System.Collections.ArrayList = New System.Collections.ArrayList()
@@ -428,7 +428,7 @@ Partial Public Class Form1
             MessageBox.Show(e1.Message, "エラー", MessageBoxButtons.OK)
         End Try
     End Sub
-    Private Sub maineme_chi_edu_school_test_val_btn5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub maineme_chi_edu_school_test_val_btn5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles maineme_chi_edu_school_test_val_btn5.Click
         Dim pi As New System.Diagnostics.ProcessStartInfo()
         Dim pro As New System.Diagnostics.Process()
         Dim objSI As System.Collections.ArrayList = New System.Collections.ArrayList()
@@ -450,7 +450,7 @@ Partial Public Class Form1
             MessageBox.Show(e1.Message, "エラー", MessageBoxButtons.OK)
         End Try
     End Sub
-    Private Sub maineme_chi_edu_school_test_val_btn6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub maineme_chi_edu_school_test_val_btn6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles maineme_chi_edu_school_test_val_btn6.Click
         Dim pi As New System.Diagnostics.ProcessStartInfo()
         Dim pro As New System.Diagnostics.Process()
         Dim objSI As System.Collections.ArrayList = New System.Collections.ArrayList()
@@ -472,7 +472,7 @@ Partial Public Class Form1
             MessageBox.Show(e1.Message, "エラー", MessageBoxButtons.OK)
         End Try
     End Sub
-    Private Sub maineme_chi_edu_school_test_val_btn7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub maineme_chi_edu_school_test_val_btn7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles maineme_chi_edu_school_test_val_btn7.Click
         Dim pi As New System.Diagnostics.ProcessStartInfo()
         Dim pro As New System.Diagnostics.Process()
         Dim objSI As System.Collections.ArrayList = New System.Collections.ArrayList()
@@ -494,7 +494,7 @@ Partial Public Class Form1
             MessageBox.Show(e1.Message, "エラー", MessageBoxButtons.OK)
         End Try
     End Sub
-    Private Sub maineme_chi_edu_school_test_val_btn8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub maineme_chi_edu_school_test_val_btn8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles maineme_chi_edu_school_test_val_btn8.Click
         Dim pi As New System.Diagnostics.ProcessStartInfo()
         Dim pro As New System.Diagnostics.Process()
         Dim objSI As System.Collections.ArrayList = New System.Collections.ArrayList()

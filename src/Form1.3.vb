@@ -8,7 +8,7 @@ Partial Public Class Form1
 
     Friend WithEvents chi_edu_ele_school_val3 As System.Windows.Forms.TextBox
 
-    Private Sub chi_edu_ele_school_val3_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub chi_edu_ele_school_val3_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles chi_edu_ele_school_val3.Validated
 
         ' EndEdit pushes the typed value into the bound row, so UpdateAll saves it. The reads
         ' below come from the database, so this save must happen first or they would see the old

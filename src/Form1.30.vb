@@ -18,7 +18,7 @@ Partial Public Class Form1
     ''' All Leave handlers in this group save through Eme_chi_edu_tbl1_3BindingSource. The later
     ''' groups differ only in their binding source.
     ''' </summary>
-    Private Sub maineme_chi_edu_mid_school_mno3_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maineme_chi_edu_mid_school_mno3_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles maineme_chi_edu_mid_school_mno3.Leave
         ' Order matters. Validate lets the focused bound control write its value, EndEdit commits
         ' the pending row edit, and only then does UpdateAll see the row as changed.
         Me.Validate()
@@ -33,7 +33,7 @@ Partial Public Class Form1
 
 #Region "高校"
 
-    Private Sub maineme_chi_edu_high_school_mno3_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maineme_chi_edu_high_school_mno3_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles maineme_chi_edu_high_school_mno3.Leave
         Me.Validate()
         Me.Eme_chi_edu_tbl1_3BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
@@ -44,7 +44,7 @@ Partial Public Class Form1
 
 #Region "大学"
 
-    Private Sub maineme_chi_edu_college_mno3_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maineme_chi_edu_college_mno3_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles maineme_chi_edu_college_mno3.Leave
         Me.Validate()
         Me.Eme_chi_edu_tbl1_3BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
@@ -55,7 +55,7 @@ Partial Public Class Form1
 
 #Region "学習等"
 
-    Private Sub maineme_chi_edu_study_mno3_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maineme_chi_edu_study_mno3_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles maineme_chi_edu_study_mno3.Leave
         Me.Validate()
         Me.Eme_chi_edu_tbl1_3BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
@@ -66,7 +66,7 @@ Partial Public Class Form1
 
 #Region "地方等（２）"
 
-    Private Sub maineme_chi_edu_area_mno3_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maineme_chi_edu_area_mno3_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles maineme_chi_edu_area_mno3.Leave
         Me.Validate()
         Me.Eme_chi_edu_tbl1_3BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
@@ -77,7 +77,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Same save sequence, through Eme_chi_edu_tbl1_4BindingSource.
     ''' </summary>
-    Private Sub maineme_chi_edu_kind_school_mno4_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maineme_chi_edu_kind_school_mno4_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles maineme_chi_edu_kind_school_mno4.Leave
         Me.Validate()
         Me.Eme_chi_edu_tbl1_4BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
@@ -87,7 +87,7 @@ Partial Public Class Form1
 
 #Region "小学校"
 
-    Private Sub maineme_chi_edu_ele_school_mno4_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maineme_chi_edu_ele_school_mno4_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles maineme_chi_edu_ele_school_mno4.Leave
         Me.Validate()
         Me.Eme_chi_edu_tbl1_4BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
@@ -98,7 +98,7 @@ Partial Public Class Form1
 
 #Region "中学校"
 
-    Private Sub maineme_chi_edu_mid_school_mno4_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maineme_chi_edu_mid_school_mno4_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles maineme_chi_edu_mid_school_mno4.Leave
         Me.Validate()
         Me.Eme_chi_edu_tbl1_4BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
@@ -109,7 +109,7 @@ Partial Public Class Form1
 
 #Region "高校"
 
-    Private Sub maineme_chi_edu_high_school_mno4_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maineme_chi_edu_high_school_mno4_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles maineme_chi_edu_high_school_mno4.Leave
         Me.Validate()
         Me.Eme_chi_edu_tbl1_4BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
@@ -120,7 +120,7 @@ Partial Public Class Form1
 
 #Region "大学"
 
-    Private Sub maineme_chi_edu_college_mno4_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maineme_chi_edu_college_mno4_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles maineme_chi_edu_college_mno4.Leave
         Me.Validate()
         Me.Eme_chi_edu_tbl1_4BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
@@ -131,7 +131,7 @@ Partial Public Class Form1
 
 #Region "学習等"
 
-    Private Sub maineme_chi_edu_study_mno4_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maineme_chi_edu_study_mno4_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles maineme_chi_edu_study_mno4.Leave
         Me.Validate()
         Me.Eme_chi_edu_tbl1_4BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
@@ -142,7 +142,7 @@ Partial Public Class Form1
 
 #Region "地方等（２）"
 
-    Private Sub maineme_chi_edu_area_mno4_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maineme_chi_edu_area_mno4_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles maineme_chi_edu_area_mno4.Leave
         Me.Validate()
         Me.Eme_chi_edu_tbl1_4BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
@@ -153,7 +153,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Same save sequence, through Eme_chi_edu_tbl1_5BindingSource.
     ''' </summary>
-    Private Sub maineme_chi_edu_kind_school_mno5_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maineme_chi_edu_kind_school_mno5_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles maineme_chi_edu_kind_school_mno5.Leave
         Me.Validate()
         Me.Eme_chi_edu_tbl1_5BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
@@ -163,7 +163,7 @@ Partial Public Class Form1
 
 #Region "小学校"
 
-    Private Sub maineme_chi_edu_ele_school_mno5_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maineme_chi_edu_ele_school_mno5_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles maineme_chi_edu_ele_school_mno5.Leave
         Me.Validate()
         Me.Eme_chi_edu_tbl1_5BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
@@ -174,7 +174,7 @@ Partial Public Class Form1
 
 #Region "中学校"
 
-    Private Sub maineme_chi_edu_mid_school_mno5_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maineme_chi_edu_mid_school_mno5_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles maineme_chi_edu_mid_school_mno5.Leave
         Me.Validate()
         Me.Eme_chi_edu_tbl1_5BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
@@ -185,7 +185,7 @@ Partial Public Class Form1
 
 #Region "高校"
 
-    Private Sub maineme_chi_edu_high_school_mno5_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maineme_chi_edu_high_school_mno5_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles maineme_chi_edu_high_school_mno5.Leave
         Me.Validate()
         Me.Eme_chi_edu_tbl1_5BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
@@ -196,7 +196,7 @@ Partial Public Class Form1
 
 #Region "大学"
 
-    Private Sub maineme_chi_edu_college_mno5_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maineme_chi_edu_college_mno5_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles maineme_chi_edu_college_mno5.Leave
         Me.Validate()
         Me.Eme_chi_edu_tbl1_5BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
@@ -207,7 +207,7 @@ Partial Public Class Form1
 
 #Region "学習等"
 
-    Private Sub maineme_chi_edu_study_mno5_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maineme_chi_edu_study_mno5_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles maineme_chi_edu_study_mno5.Leave
         Me.Validate()
         Me.Eme_chi_edu_tbl1_5BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
@@ -218,7 +218,7 @@ Partial Public Class Form1
 
 #Region "地方等（２）"
 
-    Private Sub maineme_chi_edu_area_mno5_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maineme_chi_edu_area_mno5_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles maineme_chi_edu_area_mno5.Leave
         Me.Validate()
         Me.Eme_chi_edu_tbl1_5BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
@@ -228,7 +228,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Same save sequence, through Eme_chi_edu_tbl1_6BindingSource.
     ''' </summary>
-    Private Sub maineme_chi_edu_kind_school_mno6_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maineme_chi_edu_kind_school_mno6_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles maineme_chi_edu_kind_school_mno6.Leave
         Me.Validate()
         Me.Eme_chi_edu_tbl1_6BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
@@ -238,7 +238,7 @@ Partial Public Class Form1
 
 #Region "小学校"
 
-    Private Sub maineme_chi_edu_ele_school_mno6_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maineme_chi_edu_ele_school_mno6_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles maineme_chi_edu_ele_school_mno6.Leave
         Me.Validate()
         Me.Eme_chi_edu_tbl1_6BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
@@ -250,7 +250,7 @@ Partial Public Class Form1
 #End Region
 
 #Region "中学校"
-    Private Sub maineme_chi_edu_mid_school_mno6_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maineme_chi_edu_mid_school_mno6_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles maineme_chi_edu_mid_school_mno6.Leave
         Me.Validate()
         Me.Eme_chi_edu_tbl1_6BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
@@ -261,7 +261,7 @@ Partial Public Class Form1
 
 #Region "高校"
 
-    Private Sub maineme_chi_edu_high_school_mno6_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maineme_chi_edu_high_school_mno6_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles maineme_chi_edu_high_school_mno6.Leave
         Me.Validate()
         Me.Eme_chi_edu_tbl1_6BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
@@ -272,7 +272,7 @@ Partial Public Class Form1
 
 #Region "大学"
 
-    Private Sub maineme_chi_edu_college_mno6_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maineme_chi_edu_college_mno6_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles maineme_chi_edu_college_mno6.Leave
         Me.Validate()
         Me.Eme_chi_edu_tbl1_6BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
@@ -283,7 +283,7 @@ Partial Public Class Form1
 
 #Region "学習等"
 
-    Private Sub maineme_chi_edu_study_mno6_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maineme_chi_edu_study_mno6_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles maineme_chi_edu_study_mno6.Leave
         Me.Validate()
         Me.Eme_chi_edu_tbl1_6BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
@@ -294,7 +294,7 @@ Partial Public Class Form1
 
 #Region "地方等（２）"
 
-    Private Sub maineme_chi_edu_area_mno6_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maineme_chi_edu_area_mno6_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles maineme_chi_edu_area_mno6.Leave
         Me.Validate()
         Me.Eme_chi_edu_tbl1_6BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
@@ -304,7 +304,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Same save sequence, through Eme_chi_edu_tbl1_7BindingSource.
     ''' </summary>
-    Private Sub maineme_chi_edu_kind_school_mno7_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maineme_chi_edu_kind_school_mno7_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles maineme_chi_edu_kind_school_mno7.Leave
         Me.Validate()
         Me.Eme_chi_edu_tbl1_7BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
@@ -314,7 +314,7 @@ Partial Public Class Form1
 
 #Region "小学校"
 
-    Private Sub maineme_chi_edu_ele_school_mno7_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maineme_chi_edu_ele_school_mno7_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles maineme_chi_edu_ele_school_mno7.Leave
         Me.Validate()
         Me.Eme_chi_edu_tbl1_7BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
@@ -325,7 +325,7 @@ Partial Public Class Form1
 
 #Region "中学校"
 
-    Private Sub maineme_chi_edu_mid_school_mno7_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maineme_chi_edu_mid_school_mno7_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles maineme_chi_edu_mid_school_mno7.Leave
         Me.Validate()
         Me.Eme_chi_edu_tbl1_7BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
@@ -336,7 +336,7 @@ Partial Public Class Form1
 
 #Region "高校"
 
-    Private Sub maineme_chi_edu_high_school_mno7_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maineme_chi_edu_high_school_mno7_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles maineme_chi_edu_high_school_mno7.Leave
         Me.Validate()
         Me.Eme_chi_edu_tbl1_7BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
@@ -347,7 +347,7 @@ Partial Public Class Form1
 
 #Region "大学"
 
-    Private Sub maineme_chi_edu_college_mno7_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maineme_chi_edu_college_mno7_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles maineme_chi_edu_college_mno7.Leave
         Me.Validate()
         Me.Eme_chi_edu_tbl1_7BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
@@ -358,7 +358,7 @@ Partial Public Class Form1
 
 #Region "学習等"
 
-    Private Sub maineme_chi_edu_study_mno7_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maineme_chi_edu_study_mno7_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles maineme_chi_edu_study_mno7.Leave
         Me.Validate()
         Me.Eme_chi_edu_tbl1_7BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
@@ -369,7 +369,7 @@ Partial Public Class Form1
 
 #Region "地方等（２）"
 
-    Private Sub maineme_chi_edu_area_mno7_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maineme_chi_edu_area_mno7_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles maineme_chi_edu_area_mno7.Leave
         Me.Validate()
         Me.Eme_chi_edu_tbl1_7BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
@@ -379,7 +379,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Same save sequence, through Eme_chi_edu_tbl1_8BindingSource.
     ''' </summary>
-    Private Sub maineme_chi_edu_kind_school_mno8_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maineme_chi_edu_kind_school_mno8_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles maineme_chi_edu_kind_school_mno8.Leave
         Me.Validate()
         Me.Eme_chi_edu_tbl1_8BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
@@ -389,7 +389,7 @@ Partial Public Class Form1
 
 #Region "小学校"
 
-    Private Sub maineme_chi_edu_ele_school_mno8_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maineme_chi_edu_ele_school_mno8_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles maineme_chi_edu_ele_school_mno8.Leave
         Me.Validate()
         Me.Eme_chi_edu_tbl1_8BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
@@ -400,7 +400,7 @@ Partial Public Class Form1
 
 #Region "中学校"
 
-    Private Sub maineme_chi_edu_mid_school_mno8_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maineme_chi_edu_mid_school_mno8_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles maineme_chi_edu_mid_school_mno8.Leave
         Me.Validate()
         Me.Eme_chi_edu_tbl1_8BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
@@ -411,7 +411,7 @@ Partial Public Class Form1
 
 #Region "高校"
 
-    Private Sub maineme_chi_edu_high_school_mno8_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maineme_chi_edu_high_school_mno8_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles maineme_chi_edu_high_school_mno8.Leave
         Me.Validate()
         Me.Eme_chi_edu_tbl1_8BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
@@ -422,7 +422,7 @@ Partial Public Class Form1
 
 #Region "大学"
 
-    Private Sub maineme_chi_edu_college_mno8_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maineme_chi_edu_college_mno8_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles maineme_chi_edu_college_mno8.Leave
         Me.Validate()
         Me.Eme_chi_edu_tbl1_8BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
@@ -433,7 +433,7 @@ Partial Public Class Form1
 
 #Region "学習等"
 
-    Private Sub maineme_chi_edu_study_mno8_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maineme_chi_edu_study_mno8_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles maineme_chi_edu_study_mno8.Leave
         Me.Validate()
         Me.Eme_chi_edu_tbl1_8BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
@@ -444,7 +444,7 @@ Partial Public Class Form1
 
 #Region "地方等（２）"
 
-    Private Sub maineme_chi_edu_area_mno8_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maineme_chi_edu_area_mno8_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles maineme_chi_edu_area_mno8.Leave
         Me.Validate()
         Me.Eme_chi_edu_tbl1_8BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
@@ -452,25 +452,25 @@ Partial Public Class Form1
 
 #End Region
 #Region "幼稚園"
-    Private Sub maineme_chi_edu_kind_school_val2_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maineme_chi_edu_kind_school_val2_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles maineme_chi_edu_kind_school_val2.Validated
 
     End Sub
 
 #End Region
 #Region "幼稚園"
-    Private Sub maineme_chi_edu_kind_school_val3_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maineme_chi_edu_kind_school_val3_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles maineme_chi_edu_kind_school_val3.Validated
 
     End Sub
 
 #End Region
 #Region "幼稚園"
-    Private Sub maineme_chi_edu_kind_school_val4_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maineme_chi_edu_kind_school_val4_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles maineme_chi_edu_kind_school_val4.Validated
 
     End Sub
 
 #End Region
 #Region "幼稚園"
-    Private Sub maineme_chi_edu_kind_school_val5_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maineme_chi_edu_kind_school_val5_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles maineme_chi_edu_kind_school_val5.Validated
 
 
     End Sub
@@ -478,19 +478,19 @@ Partial Public Class Form1
 #End Region
 
 #Region "幼稚園"
-    Private Sub maineme_chi_edu_kind_school_val6_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maineme_chi_edu_kind_school_val6_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles maineme_chi_edu_kind_school_val6.Validated
 
     End Sub
 
 #End Region
 #Region "幼稚園"
-    Private Sub maineme_chi_edu_kind_school_val7_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maineme_chi_edu_kind_school_val7_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles maineme_chi_edu_kind_school_val7.Validated
 
     End Sub
 
 #End Region
 #Region "幼稚園"
-    Private Sub maineme_chi_edu_kind_school_val8_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maineme_chi_edu_kind_school_val8_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles maineme_chi_edu_kind_school_val8.Validated
 
     End Sub
 
@@ -498,7 +498,7 @@ Partial Public Class Form1
 
 #Region "小学校"
 
-    Private Sub maineme_chi_edu_ele_school_val2_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maineme_chi_edu_ele_school_val2_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles maineme_chi_edu_ele_school_val2.Validated
         Dim all_upval As Double
         ' Saves first because the rows read below come back from the database. Without this, the
         ' calculation would use the previously stored selection and status.

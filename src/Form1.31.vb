@@ -11,7 +11,7 @@ Partial Public Class Form1
     ''' the six school years, saves each year's base and inflated amounts, then recomputes the
     ''' child's education totals and the plan.
     ''' </summary>
-    Private Sub maineme_chi_edu_ele_school_val3_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maineme_chi_edu_ele_school_val3_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles maineme_chi_edu_ele_school_val3.Validated
 
         ' Commit the pending edit and save it to the database first, so the reads below see the
         ' value just entered.

@@ -15,7 +15,7 @@ Partial Public Class Form1
     ''' yearly amounts, applies the education price rise, saves both sets, and then refreshes the
     ''' child's totals and the plan.
     ''' </summary>
-    Private Sub maineme_chi_edu_ele_school_val4_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maineme_chi_edu_ele_school_val4_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles maineme_chi_edu_ele_school_val4.Validated
         ' The pending edit is committed and saved before the queries below read back from the
         ' database. Without this, the re-read rows would not include it.
         Eme_chi_edu_tbl1_4BindingSource.EndEdit()

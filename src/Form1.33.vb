@@ -7,7 +7,7 @@ Partial Public Class Form1
     Friend WithEvents Eme_chi_edu_tbl1_5TableAdapter As MONEY_BALANCE_PLANNING.moneyDataSetTableAdapters.eme_chi_edu_tbl1_5TableAdapter
     Friend WithEvents maineme_chi_edu_all_upval_label5 As System.Windows.Forms.Label
 
-    Private Sub maineme_chi_edu_ele_school_val5_Validated(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub maineme_chi_edu_ele_school_val5_Validated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles maineme_chi_edu_ele_school_val5.Validated
 
         ' Pending edits are committed and written first, so the reads below see the amount just
         ' entered.

@@ -13,7 +13,7 @@ Partial Public Class Form1
     ''' Recomputes the six elementary-grade figures whenever the elementary amount is edited, then
     ''' refreshes the plan totals. Every DataTable(0) access throws if its query returns no rows.
     ''' </summary>
-    Private Sub maineme_chi_edu_ele_school_val6_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maineme_chi_edu_ele_school_val6_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles maineme_chi_edu_ele_school_val6.Validated
 
         ' EndEdit must run before UpdateAll, or the value just typed is still pending in the
         ' binding source and is not saved.

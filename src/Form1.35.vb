@@ -12,7 +12,7 @@ Partial Public Class Form1
     ''' Recomputes the per-year elementary-school amounts of the current child's emergency education
     ''' row from the edited total, saves them, then refreshes and saves the plan totals.
     ''' </summary>
-    Private Sub maineme_chi_edu_ele_school_val7_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maineme_chi_edu_ele_school_val7_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles maineme_chi_edu_ele_school_val7.Validated
 
         '応急テーブルの更新
         Eme_chi_edu_tbl1_7BindingSource.EndEdit()

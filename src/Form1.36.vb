@@ -16,7 +16,7 @@ Partial Public Class Form1
     '非常事態時対応費用 子供の教育費 小学校 計算更新処理 2015.5.4
     'オブジェクト複数回インスタンスする汚い記述を訂正しました2015.5.4
     '-------------------------------------------------------------------------
-    Private Sub maineme_chi_edu_ele_school_val8_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maineme_chi_edu_ele_school_val8_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles maineme_chi_edu_ele_school_val8.Validated
 
         '入力テーブル更新
         Me.Eme_chi_edu_tbl1_8BindingSource.EndEdit()
@@ -297,7 +297,7 @@ Partial Public Class Form1
     '非常事態時対応費用 子供の教育費 中学校 計算更新処理 2015.5.4
     'オブジェクト複数回インスタンスする汚い記述を訂正しました2015.5.4
     '-------------------------------------------------------------------------
-    Private Sub maineme_chi_edu_mid_school_val2_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maineme_chi_edu_mid_school_val2_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles maineme_chi_edu_mid_school_val2.Validated
 
         '入力テーブル更新
         Me.Eme_chi_edu_tbl1_2BindingSource.EndEdit()

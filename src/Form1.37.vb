@@ -10,7 +10,7 @@ Partial Public Class Form1
     ''' total into the bound row and UpdateAll saves it before any table is re-queried. Each GetData
     ''' below must return at least one row, because row (0) is read without a check.
     ''' </summary>
-    Private Sub maineme_chi_edu_mid_school_val3_Validated(sender As Object, e As EventArgs)
+    Private Sub maineme_chi_edu_mid_school_val3_Validated(sender As Object, e As EventArgs) Handles maineme_chi_edu_mid_school_val3.Validated
         Me.Eme_chi_edu_tbl1_3BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
         Dim tbl2db As moneyDataSet.eme_chi_edu_tbl1_3DataTable
@@ -180,7 +180,7 @@ Partial Public Class Form1
     ''' Same steps as box 3, but with the tbl1_4 binding and adapter, 4 in the read-back query, and
     ''' the "4" labels. Keep both handlers in step when changing either.
     ''' </summary>
-    Private Sub maineme_chi_edu_mid_school_val4_Validated(sender As Object, e As EventArgs)
+    Private Sub maineme_chi_edu_mid_school_val4_Validated(sender As Object, e As EventArgs) Handles maineme_chi_edu_mid_school_val4.Validated
         Me.Eme_chi_edu_tbl1_4BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
         Dim tbl2db As moneyDataSet.eme_chi_edu_tbl1_4DataTable

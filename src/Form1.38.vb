@@ -17,7 +17,7 @@ Partial Public Class Form1
     ''' amounts, applies education cost growth, stores per-year and total figures, then refreshes
     ''' the education totals.
     ''' </summary>
-    Private Sub maineme_chi_edu_high_school_val2_Validated(sender As Object, e As EventArgs)
+    Private Sub maineme_chi_edu_high_school_val2_Validated(sender As Object, e As EventArgs) Handles maineme_chi_edu_high_school_val2.Validated
         Dim all_val, all_upval As Double
         '↑all_valはmaineme_chi_edu_all_val_label2.text
 
@@ -216,7 +216,7 @@ Partial Public Class Form1
     ''' Same steps as the _2 handler, using the _3 binding source, table adapter, text box and
     ''' labels.
     ''' </summary>
-    Private Sub maineme_chi_edu_high_school_val3_Validated(sender As Object, e As EventArgs)
+    Private Sub maineme_chi_edu_high_school_val3_Validated(sender As Object, e As EventArgs) Handles maineme_chi_edu_high_school_val3.Validated
         Dim all_val, all_upval As Double
         '↑all_valはmaineme_chi_edu_all_val_label3.text
 

@@ -9,7 +9,7 @@ Partial Public Class Form1
     ''' edited. It stores them, refreshes the two totals shown for that child and recalculates the
     ''' education plan.
     ''' </summary>
-    Private Sub maineme_chi_edu_high_school_val4_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maineme_chi_edu_high_school_val4_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles maineme_chi_edu_high_school_val4.Validated
 
         ' The edit is committed and saved first because the rows read below come from the database
         ' and would not include the new value otherwise.
@@ -224,7 +224,7 @@ Partial Public Class Form1
     ''' This runs the same steps as the slot 4 handler for child slot 5, so a change to one should
     ''' be made to both.
     ''' </summary>
-    Private Sub maineme_chi_edu_high_school_val5_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maineme_chi_edu_high_school_val5_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles maineme_chi_edu_high_school_val5.Validated
 
 
         Me.Eme_chi_edu_tbl1_5BindingSource.EndEdit()

@@ -14,7 +14,7 @@ Partial Public Class Form1
     ''' education costs. The box text is used in arithmetic through implicit conversion, so empty or
     ''' non-numeric input throws.
     ''' </summary>
-    Private Sub chi_edu_ele_school_val4_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub chi_edu_ele_school_val4_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles chi_edu_ele_school_val4.Validated
 
         Dim child_edu_tbl4Data As moneyDataSet.child_edu_tbl4DataTable
         Dim fam_pat_tblData As moneyDataSet.fam_pat_tblDataTable

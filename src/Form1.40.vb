@@ -12,7 +12,7 @@ Partial Public Class Form1
     ''' Recomputes the three yearly high-school amounts for the row behind box 6, stores the plain
     ''' and inflated totals, shows them and starts the overall recalculation.
     ''' </summary>
-    Private Sub maineme_chi_edu_high_school_val6_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maineme_chi_edu_high_school_val6_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles maineme_chi_edu_high_school_val6.Validated
         ' The pending binding edit is committed and saved first, so the rows reread below already
         ' hold the typed value.
         Eme_chi_edu_tbl1_6BindingSource.EndEdit()
@@ -181,7 +181,7 @@ Partial Public Class Form1
     ''' Same steps as the box 6 handler, but for tbl1_7, label7 and a reload with 7. A change to one
     ''' handler needs the same change in the other.
     ''' </summary>
-    Private Sub maineme_chi_edu_high_school_val7_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maineme_chi_edu_high_school_val7_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles maineme_chi_edu_high_school_val7.Validated
         Eme_chi_edu_tbl1_7BindingSource.EndEdit()
         TableAdapterManager.UpdateAll(MoneyDataSet)
         Dim eme_chi_edu_tbl_0 As moneyDataSet.eme_chi_edu_tbl1_7DataTable = Eme_chi_edu_tbl1_7TableAdapter.GetData(plan_sel_family_no.Text, sel_fami_pat_no.Text)

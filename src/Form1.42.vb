@@ -20,7 +20,7 @@ Partial Public Class Form1
     ''' recalculation. Every table read here is used through Item(0), so an empty result raises an
     ''' exception.
     ''' </summary>
-    Private Sub maineme_chi_edu_college_school_val2_Validated(sender As Object, e As System.EventArgs)
+    Private Sub maineme_chi_edu_college_school_val2_Validated(sender As Object, e As System.EventArgs) Handles maineme_chi_edu_college_school_val2.Validated
         ' The pending edit is committed and written before the rows are re-read, so the reads
         ' below see the amount just typed.
         Me.Eme_chi_edu_tbl1_2BindingSource.EndEdit()

@@ -11,7 +11,7 @@ Partial Public Class Form1
     ''' yearly amounts, stores them with and without inflation, then refreshes the plan totals and
     ''' the overall recalculation.
     ''' </summary>
-    Private Sub maineme_chi_edu_college_school_val3_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maineme_chi_edu_college_school_val3_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles maineme_chi_edu_college_school_val3.Validated
 
         ' The pending edit must be committed and written before the queries below. Otherwise they
         ' read the old stored values for this child.

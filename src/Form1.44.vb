@@ -13,7 +13,7 @@ Partial Public Class Form1
     ''' university years with and without the increase rate, stores them and the child totals, and
     ''' asks cals to recalculate.
     ''' </summary>
-    Private Sub maineme_chi_edu_college_school_val4_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maineme_chi_edu_college_school_val4_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles maineme_chi_edu_college_school_val4.Validated
         ' Commits the pending edit and saves the whole DataSet first, because the rows below are
         ' read back from the database by GetData, not from the DataSet.
         Eme_chi_edu_tbl1_4BindingSource.EndEdit()

@@ -3,7 +3,7 @@ Partial Public Class Form1
 
     Friend WithEvents maineme_chi_edu_college_school_val5 As System.Windows.Forms.TextBox
 
-    Private Sub maineme_chi_edu_college_school_val5_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maineme_chi_edu_college_school_val5_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles maineme_chi_edu_college_school_val5.Validated
 
 
         ' Pending edits are committed and written to the database first. This makes the edited

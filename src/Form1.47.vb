@@ -5,7 +5,7 @@ Partial Public Class Form1
 
     Friend WithEvents maineme_chi_edu_college_school_val7 As System.Windows.Forms.TextBox
 
-    Private Sub maineme_chi_edu_college_school_val7_Validated(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub maineme_chi_edu_college_school_val7_Validated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles maineme_chi_edu_college_school_val7.Validated
         Dim a As Double
         Dim b As Double
         Dim as_t As Double

@@ -1,7 +1,7 @@
 Partial Class Form1
     Inherits System.Windows.Forms.Form
 
-    Private Sub maineme_chi_edu_college_school_val8_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maineme_chi_edu_college_school_val8_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles maineme_chi_edu_college_school_val8.Validated
         ' The edited value is committed and saved first, so the row read back below reflects it.
         Eme_chi_edu_tbl1_8BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
@@ -335,7 +335,7 @@ Partial Class Form1
     End Sub
 
 
-    Private Sub maineme_child_mar_datalist_CellBeginEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellCancelEventArgs)
+    Private Sub maineme_child_mar_datalist_CellBeginEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellCancelEventArgs) Handles maineme_child_mar_datalist.CellBeginEdit
         ' Row index 6 is the seventh row. Editing it is refused once the grid holds seven rows,
         ' keeping entries to six.
         If maineme_child_mar_datalist.RowCount >= 7 And e.RowIndex >= 6 Then
@@ -402,14 +402,14 @@ Partial Class Form1
     ''' New rows take the current plan keys and emergency pattern 1, matching the 1 used in
     ''' hope_aid_year_up above.
     ''' </summary>
-    Private Sub maineme_child_mar_datalist_DefaultValuesNeeded(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs)
+    Private Sub maineme_child_mar_datalist_DefaultValuesNeeded(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles maineme_child_mar_datalist.DefaultValuesNeeded
         e.Row.Cells("mainemechildmar_family_no_colum").Value = plan_sel_family_no.Text
         e.Row.Cells("mainemechildmar_fami_pat_no_colum").Value = sel_fami_pat_no.Text
         e.Row.Cells("mainemechildmar_emergency_pat_no_colum").Value = 1
 
     End Sub
 
-    Private Sub maineme_child_mar_datalist_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub maineme_child_mar_datalist_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles maineme_child_mar_datalist.CellEnter
         Dim col_ime(2) As Integer
         col_ime(0) = 1
         col_ime(1) = 2

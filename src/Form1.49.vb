@@ -33,7 +33,7 @@ Partial Public Class Form1
     ''' Empty input is never checked, and column 0 and the columns after 3 are accepted as typed.
     ''' obj is late-bound, so it must be set before any cell is validated.
     ''' </summary>
-    Private Sub maineme_child_mar_datalist_CellValidating(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellValidatingEventArgs)
+    Private Sub maineme_child_mar_datalist_CellValidating(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellValidatingEventArgs) Handles maineme_child_mar_datalist.CellValidating
 
         Dim ic As String
         ic = e.FormattedValue.ToString()
@@ -589,7 +589,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub subeme_house_datalist_CellBeginEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellCancelEventArgs)
+    Private Sub subeme_house_datalist_CellBeginEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellCancelEventArgs) Handles subeme_house_datalist.CellBeginEdit
 
         Dim dataGridView As DataGridView = CType(sender, DataGridView)
 
@@ -623,7 +623,7 @@ Partial Public Class Form1
     ''' New rows take the current family and pattern numbers, so that after UpdateAll the Fill
     ''' filtered by those two numbers loads them again. emergency_pat_no is always set to 2.
     ''' </summary>
-    Private Sub subeme_house_datalist_DefaultValuesNeeded(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs)
+    Private Sub subeme_house_datalist_DefaultValuesNeeded(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles subeme_house_datalist.DefaultValuesNeeded
         ' 「DataGridView」にデフォルト値を設定します。
         e.Row.Cells("subemehouse_family_no_colum").Value = plan_sel_family_no.Text
         e.Row.Cells("subemehouse_fami_pat_no_colum").Value = sel_fami_pat_no.Text

@@ -11,7 +11,7 @@ Partial Public Class Form1
     ''' Splits the confirmed elementary school total into six yearly amounts, applies yearly growth,
     ''' saves them and refreshes the totals.
     ''' </summary>
-    Private Sub chi_edu_ele_school_val5_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub chi_edu_ele_school_val5_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles chi_edu_ele_school_val5.Validated
 
         ' The typed total is committed and saved first, so GetData below reads back the new value.
         Me.Child_edu_tbl5BindingSource.EndEdit()

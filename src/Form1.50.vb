@@ -14,7 +14,7 @@ Partial Public Class Form1
     Friend WithEvents subemedurablegoods_emergency_pat_no_colum As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents subemehouse_realestateno_colum As System.Windows.Forms.DataGridViewComboBoxColumn
 
-    Private Sub subeme_house_datalist_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub subeme_house_datalist_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles subeme_house_datalist.CellEnter
         Dim CellSet() As Integer = {1, 2, 3, 6, 10, 11, 13, 14, 16, 17, 18, 19, 20, 21}
         obj.RSet(subeme_house_datalist, CellSet)
 
@@ -68,7 +68,7 @@ Partial Public Class Form1
         End Select
     End Sub
 
-    Private Sub subeme_house_datalist_CellValidating(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellValidatingEventArgs)
+    Private Sub subeme_house_datalist_CellValidating(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellValidatingEventArgs) Handles subeme_house_datalist.CellValidating
         Dim dg As DataGridView = DirectCast(sender, DataGridView)
         '新しい値がコンボボックスのリストにない時、新しい項目を追加する
         '「空白」と「新しい値」が現在のリストになくてもコンボボックスに追加される
@@ -141,7 +141,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub subeme_durable_goods_datalist_CellBeginEdit(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellCancelEventArgs)
+    Private Sub subeme_durable_goods_datalist_CellBeginEdit(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellCancelEventArgs) Handles subeme_durable_goods_datalist.CellBeginEdit
         ' Once the grid holds 11 or more rows, any row at index 10 or beyond cannot be edited, so
         ' only the first 10 rows take input.
         If subeme_durable_goods_datalist.RowCount >= 11 And e.RowIndex >= 10 Then
@@ -252,7 +252,7 @@ Partial Public Class Form1
                                                       CInt(Me.sel_fami_pat_no.Text))
     End Sub
 
-    Private Sub subeme_durable_goods_datalist_DefaultValuesNeeded(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs)
+    Private Sub subeme_durable_goods_datalist_DefaultValuesNeeded(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles subeme_durable_goods_datalist.DefaultValuesNeeded
         ' New rows take the current family and pattern numbers so the saved row links to this
         ' plan. The emergency pattern number is always 2 for this grid.
         e.Row.Cells("subemedurablegoods_family_no_colum").Value() = plan_sel_family_no.Text
@@ -260,7 +260,7 @@ Partial Public Class Form1
         e.Row.Cells("subemedurablegoods_emergency_pat_no_colum").Value() = 2
     End Sub
 
-    Private Sub subeme_durable_goods_datalist_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub subeme_durable_goods_datalist_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles subeme_durable_goods_datalist.CellEnter
         Dim CellSet() As Integer = {1, 2, 3, 4, 5}
         obj.RSet(subeme_durable_goods_datalist, CellSet)
         Select Case e.ColumnIndex

@@ -11,7 +11,7 @@ Imports Microsoft.VisualBasic.PowerPacks.Printing
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Private Sub subeme_durable_goods_datalist_CellValidating(sender As Object, e As DataGridViewCellValidatingEventArgs)
+    Private Sub subeme_durable_goods_datalist_CellValidating(sender As Object, e As DataGridViewCellValidatingEventArgs) Handles subeme_durable_goods_datalist.CellValidating
 
         Dim dgvObj As DataGridView = CType(sender, DataGridView)
         ' The name combo accepts free text. The typed value is added to Items before it is stored,
@@ -52,7 +52,7 @@ Partial Public Class Form1
         End With
 
     End Sub
-    Private Sub subeme_leisure_datalist_CellBeginEdit(sender As Object, e As DataGridViewCellCancelEventArgs)
+    Private Sub subeme_leisure_datalist_CellBeginEdit(sender As Object, e As DataGridViewCellCancelEventArgs) Handles subeme_leisure_datalist.CellBeginEdit
         ' Once the grid holds nine or more rows, editing row index 8 or above is cancelled, so
         ' only rows 0 to 7 can take entries. If the grid shows a new-entry row, it counts toward
         ' RowCount.
@@ -135,7 +135,7 @@ Partial Public Class Form1
         Eme_leisure_tbl1TableAdapter.Fill(Me.MoneyDataSet.eme_leisure_tbl1, plan_sel_family_no.Text, sel_fami_pat_no.Text)
     End Sub
 
-    Private Sub subeme_leisure_datalist_DefaultValuesNeeded(sender As Object, e As DataGridViewRowEventArgs)
+    Private Sub subeme_leisure_datalist_DefaultValuesNeeded(sender As Object, e As DataGridViewRowEventArgs) Handles subeme_leisure_datalist.DefaultValuesNeeded
         e.Row.Cells("subemeleisure_family_no_colum").Value = plan_sel_family_no.Text
         e.Row.Cells("subemeleisure_fami_pat_no_colum").Value = sel_fami_pat_no.Text
         ' New rows take the selected family and pattern, with emergency pattern number 2, so that
@@ -144,7 +144,7 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub subeme_leisure_datalist_CellEnter(sender As Object, e As DataGridViewCellEventArgs)
+    Private Sub subeme_leisure_datalist_CellEnter(sender As Object, e As DataGridViewCellEventArgs) Handles subeme_leisure_datalist.CellEnter
 
         Dim columns As Integer() = {1, 2, 3, 4, 5}
         With obj
@@ -250,13 +250,13 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub subeme_second_life_datalist_DefaultValuesNeeded(sender As Object, e As DataGridViewRowEventArgs)
+    Private Sub subeme_second_life_datalist_DefaultValuesNeeded(sender As Object, e As DataGridViewRowEventArgs) Handles subeme_second_life_datalist.DefaultValuesNeeded
         e.Row.Cells("subemesecondlife_family_no_colum").Value = plan_sel_family_no.Text
         e.Row.Cells("subemesecondlife_fami_pat_no_colum").Value = sel_fami_pat_no.Text
         e.Row.Cells("subemesecondlife_emergency_pat_no_colum").Value = 2
     End Sub
 
-    Private Sub subeme_second_life_datalist_CellEnter(sender As Object, e As DataGridViewCellEventArgs)
+    Private Sub subeme_second_life_datalist_CellEnter(sender As Object, e As DataGridViewCellEventArgs) Handles subeme_second_life_datalist.CellEnter
 
         Dim columns As Integer() = {0, 1}
         With obj
@@ -271,7 +271,7 @@ Partial Public Class Form1
         End Select
     End Sub
 
-    Private Sub subeme_second_life_datalist_CellValidating(sender As Object, e As DataGridViewCellValidatingEventArgs)
+    Private Sub subeme_second_life_datalist_CellValidating(sender As Object, e As DataGridViewCellValidatingEventArgs) Handles subeme_second_life_datalist.CellValidating
         Dim text As String = e.FormattedValue.ToString
         If text = "" Then
             Exit Sub
@@ -286,7 +286,7 @@ Partial Public Class Form1
         End With
     End Sub
 
-    Private Sub subeme_durable_goods_chg_combo_Leave(sender As Object, e As EventArgs)
+    Private Sub subeme_durable_goods_chg_combo_Leave(sender As Object, e As EventArgs) Handles subeme_durable_goods_chg_combo.Leave
         ' Validate pushes any pending control edit into the binding before EndEdit and the save.
         ' Without it, the last typed value could be left out.
         Me.Validate()
@@ -294,37 +294,37 @@ Partial Public Class Form1
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
     End Sub
 
-    Private Sub subeme_durable_goods_chg_Leave(sender As Object, e As EventArgs)
+    Private Sub subeme_durable_goods_chg_Leave(sender As Object, e As EventArgs) Handles subeme_durable_goods_chg.Leave
         Me.Validate()
         Emergencypattbl1BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
     End Sub
 
-    Private Sub subeme_leisure_chg_combo_Leave(sender As Object, e As EventArgs)
+    Private Sub subeme_leisure_chg_combo_Leave(sender As Object, e As EventArgs) Handles subeme_leisure_chg_combo.Leave
         Me.Validate()
         Emergencypattbl1BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
     End Sub
 
-    Private Sub subeme_leisure_chg_Leave(sender As Object, e As EventArgs)
+    Private Sub subeme_leisure_chg_Leave(sender As Object, e As EventArgs) Handles subeme_leisure_chg.Leave
         Me.Validate()
         Emergencypattbl1BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
     End Sub
 
-    Private Sub subeme_second_life_chg_combo_Leave(sender As Object, e As EventArgs)
+    Private Sub subeme_second_life_chg_combo_Leave(sender As Object, e As EventArgs) Handles subeme_second_life_chg_combo.Leave
         Me.Validate()
         Emergencypattbl1BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
     End Sub
 
-    Private Sub subeme_second_life_chg_Leave(sender As Object, e As EventArgs)
+    Private Sub subeme_second_life_chg_Leave(sender As Object, e As EventArgs) Handles subeme_second_life_chg.Leave
         Me.Validate()
         Emergencypattbl1BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
     End Sub
 
-    Private Sub subeme_arrd_found_combo_Leave(sender As Object, e As EventArgs)
+    Private Sub subeme_arrd_found_combo_Leave(sender As Object, e As EventArgs) Handles subeme_arrd_found_combo.Leave
         Me.Validate()
         Arrdfoundtbl1BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)

@@ -20,7 +20,7 @@ Partial Public Class Form1
     ''' and saves the family totals. If there is no master row, only the save at the top takes
     ''' effect.
     ''' </summary>
-    Private Sub subeme_chi_edu_mid_school_val1_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub subeme_chi_edu_mid_school_val1_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles subeme_chi_edu_mid_school_val1.Validated
 
         ' Commit the pending edit and save the dataset before the queries below, so they read the
         ' newly entered cost rather than the old row.
@@ -219,7 +219,7 @@ Partial Public Class Form1
     ''' Same steps as the middle-school handler for the high-school total, with a later offset and
     ''' middle-school pupils counted as not yet started.
     ''' </summary>
-    Private Sub subeme_chi_edu_high_school_val1_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub subeme_chi_edu_high_school_val1_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles subeme_chi_edu_high_school_val1.Validated
 
         Me.Eme_chi_edu_tbl2_1BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)

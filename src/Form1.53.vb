@@ -13,7 +13,7 @@ Partial Public Class Form1
 
 #Region "子供の教育費　長女（内容）"
 
-    Private Sub subeme_chi_edu_college_school_val1_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub subeme_chi_edu_college_school_val1_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles subeme_chi_edu_college_school_val1.Validated
 
         Dim aver_first As Double
         Dim aver_next As Double
@@ -463,7 +463,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub subeme_chi_edu_school_test_val_btn2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub subeme_chi_edu_school_test_val_btn2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles subeme_chi_edu_school_test_val_btn2.Click
 
 
         ' Only FileName is set, so the PDF opens in whatever application is registered for it.
@@ -498,7 +498,7 @@ Partial Public Class Form1
     ''' Does the same as the btn2 handler, as do the btn4 to btn8 handlers below. They all open the
     ''' same PDF.
     ''' </summary>
-    Private Sub subeme_chi_edu_school_test_val_btn3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub subeme_chi_edu_school_test_val_btn3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles subeme_chi_edu_school_test_val_btn3.Click
 
 
         Dim myProcessStartInfo As New ProcessStartInfo()
@@ -527,7 +527,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub subeme_chi_edu_school_test_val_btn4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub subeme_chi_edu_school_test_val_btn4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles subeme_chi_edu_school_test_val_btn4.Click
 
 
         Dim myProcessStartInfo As New ProcessStartInfo()
@@ -556,7 +556,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub subeme_chi_edu_school_test_val_btn5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub subeme_chi_edu_school_test_val_btn5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles subeme_chi_edu_school_test_val_btn5.Click
 
 
         Dim myProcessStartInfo As New ProcessStartInfo()
@@ -585,7 +585,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub subeme_chi_edu_school_test_val_btn6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub subeme_chi_edu_school_test_val_btn6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles subeme_chi_edu_school_test_val_btn6.Click
 
 
         Dim myProcessStartInfo As New ProcessStartInfo()
@@ -613,7 +613,7 @@ Partial Public Class Form1
         End Try
 
     End Sub
-    Private Sub subeme_chi_edu_school_test_val_btn7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub subeme_chi_edu_school_test_val_btn7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles subeme_chi_edu_school_test_val_btn7.Click
 
 
         Dim myProcessStartInfo As New ProcessStartInfo()
@@ -641,7 +641,7 @@ Partial Public Class Form1
         End Try
 
     End Sub
-    Private Sub subeme_chi_edu_school_test_val_btn8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub subeme_chi_edu_school_test_val_btn8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles subeme_chi_edu_school_test_val_btn8.Click
 
 
         Dim myProcessStartInfo As New ProcessStartInfo()

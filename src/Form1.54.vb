@@ -21,7 +21,7 @@ Partial Public Class Form1
     ''' Each Leave handler saves through the binding source for its own year: tbl2_3 in this region,
     ''' up to tbl2_8 in the last.
     ''' </summary>
-    Private Sub subeme_chi_edu_mid_school_mno3_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub subeme_chi_edu_mid_school_mno3_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles subeme_chi_edu_mid_school_mno3.Leave
         '@mno単位にデータを更新する
         Me.Validate()
         ' Order matters. Validate pushes the control value to its binding, and EndEdit commits the
@@ -33,28 +33,28 @@ Partial Public Class Form1
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
     End Sub
 
-    Private Sub subeme_chi_edu_high_school_mno3_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub subeme_chi_edu_high_school_mno3_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles subeme_chi_edu_high_school_mno3.Leave
         '@mno単位にデータを更新する
         Me.Validate()
         Me.Eme_chi_edu_tbl2_3BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
     End Sub
 
-    Private Sub subeme_chi_edu_college_mno3_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub subeme_chi_edu_college_mno3_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles subeme_chi_edu_college_mno3.Leave
         '@mno単位にデータを更新する
         Me.Validate()
         Me.Eme_chi_edu_tbl2_3BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
     End Sub
 
-    Private Sub subeme_chi_edu_study_mno3_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub subeme_chi_edu_study_mno3_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles subeme_chi_edu_study_mno3.Leave
         '@mno単位にデータを更新する
         Me.Validate()
         Me.Eme_chi_edu_tbl2_3BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
     End Sub
 
-    Private Sub subeme_chi_edu_area_mno3_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub subeme_chi_edu_area_mno3_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles subeme_chi_edu_area_mno3.Leave
         '@mno単位にデータを更新する
         Me.Validate()
         Me.Eme_chi_edu_tbl2_3BindingSource.EndEdit()
@@ -64,48 +64,48 @@ Partial Public Class Form1
 #End Region
 
 #Region "3年目（12月31日）"
-    Private Sub subeme_chi_edu_kind_school_mno4_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub subeme_chi_edu_kind_school_mno4_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles subeme_chi_edu_kind_school_mno4.Leave
         '@mno単位にデータを更新する
         Me.Validate()
         ' Same save order, committing through the tbl2_4 binding source.
         Me.Eme_chi_edu_tbl2_4BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
     End Sub
-    Private Sub subeme_chi_edu_ele_school_mno4_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub subeme_chi_edu_ele_school_mno4_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles subeme_chi_edu_ele_school_mno4.Leave
         '@mno単位にデータを更新する
         Me.Validate()
         Me.Eme_chi_edu_tbl2_4BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
     End Sub
-    Private Sub subeme_chi_edu_mid_school_mno4_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
-        '@mno単位にデータを更新する
-        Me.Validate()
-        Me.Eme_chi_edu_tbl2_4BindingSource.EndEdit()
-        Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
-    End Sub
-
-    Private Sub subeme_chi_edu_high_school_mno4_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub subeme_chi_edu_mid_school_mno4_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles subeme_chi_edu_mid_school_mno4.Leave
         '@mno単位にデータを更新する
         Me.Validate()
         Me.Eme_chi_edu_tbl2_4BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
     End Sub
 
-    Private Sub subeme_chi_edu_college_mno4_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub subeme_chi_edu_high_school_mno4_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles subeme_chi_edu_high_school_mno4.Leave
         '@mno単位にデータを更新する
         Me.Validate()
         Me.Eme_chi_edu_tbl2_4BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
     End Sub
 
-    Private Sub subeme_chi_edu_study_mno4_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub subeme_chi_edu_college_mno4_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles subeme_chi_edu_college_mno4.Leave
         '@mno単位にデータを更新する
         Me.Validate()
         Me.Eme_chi_edu_tbl2_4BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
     End Sub
 
-    Private Sub subeme_chi_edu_area_mno4_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub subeme_chi_edu_study_mno4_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles subeme_chi_edu_study_mno4.Leave
+        '@mno単位にデータを更新する
+        Me.Validate()
+        Me.Eme_chi_edu_tbl2_4BindingSource.EndEdit()
+        Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
+    End Sub
+
+    Private Sub subeme_chi_edu_area_mno4_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles subeme_chi_edu_area_mno4.Leave
         '@mno単位にデータを更新する
         Me.Validate()
         Me.Eme_chi_edu_tbl2_4BindingSource.EndEdit()
@@ -115,7 +115,7 @@ Partial Public Class Form1
 #End Region
 
 #Region "4年目（12月31日）"
-    Private Sub subeme_chi_edu_kind_school_mno5_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub subeme_chi_edu_kind_school_mno5_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles subeme_chi_edu_kind_school_mno5.Leave
         '@mno単位にデータを更新する
         Me.Validate()
         ' Same save order, committing through the tbl2_5 binding source.
@@ -123,42 +123,42 @@ Partial Public Class Form1
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
     End Sub
 
-    Private Sub subeme_chi_edu_ele_school_mno5_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub subeme_chi_edu_ele_school_mno5_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles subeme_chi_edu_ele_school_mno5.Leave
         '@mno単位にデータを更新する
         Me.Validate()
         Me.Eme_chi_edu_tbl2_5BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
     End Sub
 
-    Private Sub subeme_chi_edu_mid_school_mno5_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub subeme_chi_edu_mid_school_mno5_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles subeme_chi_edu_mid_school_mno5.Leave
         '@mno単位にデータを更新する
         Me.Validate()
         Me.Eme_chi_edu_tbl2_5BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
     End Sub
 
-    Private Sub subeme_chi_edu_high_school_mno5_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub subeme_chi_edu_high_school_mno5_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles subeme_chi_edu_high_school_mno5.Leave
         '@mno単位にデータを更新する
         Me.Validate()
         Me.Eme_chi_edu_tbl2_5BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
     End Sub
 
-    Private Sub subeme_chi_edu_college_mno5_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub subeme_chi_edu_college_mno5_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles subeme_chi_edu_college_mno5.Leave
         '@mno単位にデータを更新する
         Me.Validate()
         Me.Eme_chi_edu_tbl2_5BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
     End Sub
 
-    Private Sub subeme_chi_edu_study_mno5_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub subeme_chi_edu_study_mno5_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles subeme_chi_edu_study_mno5.Leave
         '@mno単位にデータを更新する
         Me.Validate()
         Me.Eme_chi_edu_tbl2_5BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
     End Sub
 
-    Private Sub subeme_chi_edu_area_mno5_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub subeme_chi_edu_area_mno5_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles subeme_chi_edu_area_mno5.Leave
         '@mno単位にデータを更新する
         Me.Validate()
         Me.Eme_chi_edu_tbl2_5BindingSource.EndEdit()
@@ -168,7 +168,7 @@ Partial Public Class Form1
 #End Region
 
 #Region "5年目（12月31日）"
-    Private Sub subeme_chi_edu_kind_school_mno6_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub subeme_chi_edu_kind_school_mno6_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles subeme_chi_edu_kind_school_mno6.Leave
         '@mno単位にデータを更新する
         Me.Validate()
         ' Same save order, committing through the tbl2_6 binding source.
@@ -176,42 +176,42 @@ Partial Public Class Form1
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
     End Sub
 
-    Private Sub subeme_chi_edu_ele_school_mno6_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub subeme_chi_edu_ele_school_mno6_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles subeme_chi_edu_ele_school_mno6.Leave
         '@mno単位にデータを更新する
         Me.Validate()
         Me.Eme_chi_edu_tbl2_6BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
     End Sub
 
-    Private Sub subeme_chi_edu_mid_school_mno6_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub subeme_chi_edu_mid_school_mno6_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles subeme_chi_edu_mid_school_mno6.Leave
         '@mno単位にデータを更新する
         Me.Validate()
         Me.Eme_chi_edu_tbl2_6BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
     End Sub
 
-    Private Sub subeme_chi_edu_high_school_mno6_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub subeme_chi_edu_high_school_mno6_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles subeme_chi_edu_high_school_mno6.Leave
         '@mno単位にデータを更新する
         Me.Validate()
         Me.Eme_chi_edu_tbl2_6BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
     End Sub
 
-    Private Sub subeme_chi_edu_college_mno6_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub subeme_chi_edu_college_mno6_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles subeme_chi_edu_college_mno6.Leave
         '@mno単位にデータを更新する
         Me.Validate()
         Me.Eme_chi_edu_tbl2_6BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
     End Sub
 
-    Private Sub subeme_chi_edu_study_mno6_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub subeme_chi_edu_study_mno6_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles subeme_chi_edu_study_mno6.Leave
         '@mno単位にデータを更新する
         Me.Validate()
         Me.Eme_chi_edu_tbl2_6BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
     End Sub
 
-    Private Sub subeme_chi_edu_area_mno6_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub subeme_chi_edu_area_mno6_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles subeme_chi_edu_area_mno6.Leave
         '@mno単位にデータを更新する
         Me.Validate()
         Me.Eme_chi_edu_tbl2_6BindingSource.EndEdit()
@@ -220,7 +220,7 @@ Partial Public Class Form1
 #End Region
 
 #Region "6年目（12月31日"
-    Private Sub subeme_chi_edu_kind_school_mno7_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub subeme_chi_edu_kind_school_mno7_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles subeme_chi_edu_kind_school_mno7.Leave
         '@mno単位にデータを更新する
         Me.Validate()
         ' Same save order, committing through the tbl2_7 binding source.
@@ -228,42 +228,42 @@ Partial Public Class Form1
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
     End Sub
 
-    Private Sub subeme_chi_edu_ele_school_mno7_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub subeme_chi_edu_ele_school_mno7_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles subeme_chi_edu_ele_school_mno7.Leave
         '@mno単位にデータを更新する
         Me.Validate()
         Me.Eme_chi_edu_tbl2_7BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
     End Sub
 
-    Private Sub subeme_chi_edu_mid_school_mno7_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub subeme_chi_edu_mid_school_mno7_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles subeme_chi_edu_mid_school_mno7.Leave
         '@mno単位にデータを更新する
         Me.Validate()
         Me.Eme_chi_edu_tbl2_7BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
     End Sub
 
-    Private Sub subeme_chi_edu_high_school_mno7_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub subeme_chi_edu_high_school_mno7_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles subeme_chi_edu_high_school_mno7.Leave
         '@mno単位にデータを更新する
         Me.Validate()
         Me.Eme_chi_edu_tbl2_7BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
     End Sub
 
-    Private Sub subeme_chi_edu_college_mno7_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub subeme_chi_edu_college_mno7_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles subeme_chi_edu_college_mno7.Leave
         '@mno単位にデータを更新する
         Me.Validate()
         Me.Eme_chi_edu_tbl2_7BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
     End Sub
 
-    Private Sub subeme_chi_edu_study_mno7_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub subeme_chi_edu_study_mno7_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles subeme_chi_edu_study_mno7.Leave
         '@mno単位にデータを更新する
         Me.Validate()
         Me.Eme_chi_edu_tbl2_7BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
     End Sub
 
-    Private Sub subeme_chi_edu_area_mno7_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub subeme_chi_edu_area_mno7_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles subeme_chi_edu_area_mno7.Leave
         '@mno単位にデータを更新する
         Me.Validate()
         Me.Eme_chi_edu_tbl2_7BindingSource.EndEdit()
@@ -273,7 +273,7 @@ Partial Public Class Form1
 #End Region
 
 #Region "7年目（12月31日）"
-    Private Sub subeme_chi_edu_kind_school_mno8_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub subeme_chi_edu_kind_school_mno8_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles subeme_chi_edu_kind_school_mno8.Leave
         '@mno単位にデータを更新する
         Me.Validate()
         ' Same save order, committing through the tbl2_8 binding source.
@@ -281,42 +281,42 @@ Partial Public Class Form1
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
     End Sub
 
-    Private Sub subeme_chi_edu_ele_school_mno8_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub subeme_chi_edu_ele_school_mno8_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles subeme_chi_edu_ele_school_mno8.Leave
         '@mno単位にデータを更新する
         Me.Validate()
         Me.Eme_chi_edu_tbl2_8BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
     End Sub
 
-    Private Sub subeme_chi_edu_mid_school_mno8_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub subeme_chi_edu_mid_school_mno8_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles subeme_chi_edu_mid_school_mno8.Leave
         '@mno単位にデータを更新する
         Me.Validate()
         Me.Eme_chi_edu_tbl2_8BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
     End Sub
 
-    Private Sub subeme_chi_edu_high_school_mno8_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub subeme_chi_edu_high_school_mno8_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles subeme_chi_edu_high_school_mno8.Leave
         '@mno単位にデータを更新する
         Me.Validate()
         Me.Eme_chi_edu_tbl2_8BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
     End Sub
 
-    Private Sub subeme_chi_edu_college_mno8_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub subeme_chi_edu_college_mno8_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles subeme_chi_edu_college_mno8.Leave
         '@mno単位にデータを更新する
         Me.Validate()
         Me.Eme_chi_edu_tbl2_8BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
     End Sub
 
-    Private Sub subeme_chi_edu_study_mno8_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub subeme_chi_edu_study_mno8_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles subeme_chi_edu_study_mno8.Leave
         '@mno単位にデータを更新する
         Me.Validate()
         Me.Eme_chi_edu_tbl2_8BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
     End Sub
 
-    Private Sub subeme_chi_edu_area_mno8_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub subeme_chi_edu_area_mno8_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles subeme_chi_edu_area_mno8.Leave
         '@mno単位にデータを更新する
         Me.Validate()
         Me.Eme_chi_edu_tbl2_8BindingSource.EndEdit()
@@ -327,36 +327,36 @@ Partial Public Class Form1
 
 #Region "小項目イベント（アップデート）"
 
-    Private Sub subeme_chi_edu_kind_school_val2_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub subeme_chi_edu_kind_school_val2_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles subeme_chi_edu_kind_school_val2.Validated
 
     End Sub
 
-    Private Sub subeme_chi_edu_kind_school_val3_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub subeme_chi_edu_kind_school_val3_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles subeme_chi_edu_kind_school_val3.Validated
 
     End Sub
 
-    Private Sub subeme_chi_edu_kind_school_val4_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub subeme_chi_edu_kind_school_val4_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles subeme_chi_edu_kind_school_val4.Validated
 
     End Sub
 
-    Private Sub subeme_chi_edu_kind_school_val5_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub subeme_chi_edu_kind_school_val5_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles subeme_chi_edu_kind_school_val5.Validated
 
     End Sub
 
-    Private Sub subeme_chi_edu_kind_school_val6_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub subeme_chi_edu_kind_school_val6_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles subeme_chi_edu_kind_school_val6.Validated
 
     End Sub
 
-    Private Sub subeme_chi_edu_kind_school_val7_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub subeme_chi_edu_kind_school_val7_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles subeme_chi_edu_kind_school_val7.Validated
 
     End Sub
 
-    Private Sub subeme_chi_edu_kind_school_val8_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub subeme_chi_edu_kind_school_val8_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles subeme_chi_edu_kind_school_val8.Validated
 
     End Sub
 
 #Region "2年目（2月1日）"
-    Private Sub subeme_chi_edu_ele_school_val2_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub subeme_chi_edu_ele_school_val2_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles subeme_chi_edu_ele_school_val2.Validated
         ' The edit is saved first because the tbl2_2 rows are read back below. That way the
         ' status, grade and keys used match what was just entered.
         Me.Eme_chi_edu_tbl2_2BindingSource.EndEdit()

@@ -14,7 +14,7 @@ Partial Public Class Form1
     ''' totals and saves all of this child's education costs before the overall education
     ''' calculation runs.
     ''' </summary>
-    Private Sub subeme_chi_edu_ele_school_val3_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub subeme_chi_edu_ele_school_val3_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles subeme_chi_edu_ele_school_val3.Validated
 
 
         ' Commit the edit and save before anything is read back. Otherwise the queries below would

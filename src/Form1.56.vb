@@ -13,7 +13,7 @@ Partial Public Class Form1
     ''' then rebuilds this child's six yearly elementary amounts and the child's totals from the
     ''' stored data.
     ''' </summary>
-    Private Sub subeme_chi_edu_ele_school_val4_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub subeme_chi_edu_ele_school_val4_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles subeme_chi_edu_ele_school_val4.Validated
 
         ' The pending edit is committed to the dataset first. Without it, UpdateAll would not see
         ' the new value.

@@ -16,7 +16,7 @@ Partial Public Class Form1
     ''' Recomputes the six yearly elementary-school amounts and their increased values from the
     ''' edited amount, saves them, then rewrites and shows the plan totals.
     ''' </summary>
-    Private Sub subeme_chi_edu_ele_school_val5_Validated(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub subeme_chi_edu_ele_school_val5_Validated(ByVal sender As Object, ByVal e As EventArgs) Handles subeme_chi_edu_ele_school_val5.Validated
 
         ' The pending edit is committed and written before the rows are reread, so the lookups
         ' below see the amount just entered.

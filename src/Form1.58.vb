@@ -19,7 +19,7 @@ Partial Public Class Form1
     ''' and refreshes the child's totals. The box text is converted to a number implicitly, so
     ''' non-numeric text throws.
     ''' </summary>
-    Private Sub subeme_chi_edu_ele_school_val6_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub subeme_chi_edu_ele_school_val6_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles subeme_chi_edu_ele_school_val6.Validated
         Dim edu_dt As moneyDataSet.eme_chi_edu_tbl2_6DataTable
         Dim edu_dt3 As moneyDataSet.edu_mstDataTable
         Dim fam_pat_dt As moneyDataSet.fam_pat_tblDataTable

@@ -14,7 +14,7 @@ Partial Public Class Form1
     Friend WithEvents Eme_chi_edu_tbl2_7TableAdapter As MONEY_BALANCE_PLANNING.moneyDataSetTableAdapters.eme_chi_edu_tbl2_7TableAdapter
     Friend WithEvents subeme_chi_edu_all_upval_label7 As System.Windows.Forms.Label
 
-    Private Sub subeme_chi_edu_ele_school_val7_Validated(sender As Object, e As EventArgs)
+    Private Sub subeme_chi_edu_ele_school_val7_Validated(sender As Object, e As EventArgs) Handles subeme_chi_edu_ele_school_val7.Validated
         ' Committing the binding edit and then saving all pending changes must come first, so that
         ' the rows read below include the value just typed.
         Eme_chi_edu_tbl2_7BindingSource.EndEdit()

@@ -16,7 +16,7 @@ Partial Public Class Form1
     ''' elementary grades, applies the yearly price increase, saves per-grade and total amounts, and
     ''' then triggers the overall plan recalculation.
     ''' </summary>
-    Private Sub chi_edu_ele_school_val6_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub chi_edu_ele_school_val6_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles chi_edu_ele_school_val6.Validated
         ' Commit and save the edit before anything is read back, so the rows fetched below already
         ' contain it.
         Me.Child_edu_tbl6BindingSource.EndEdit()

@@ -15,7 +15,7 @@ Partial Public Class Form1
     ''' entered total into yearly amounts, inflates them, saves them and refreshes the totals. Every
     ''' query below must return at least one row, because Item(0) on an empty table throws.
     ''' </summary>
-    Private Sub subeme_chi_edu_mid_school_val3_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub subeme_chi_edu_mid_school_val3_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles subeme_chi_edu_mid_school_val3.Validated
         Dim child_school_year As Double
         Dim d2 As Integer
         Dim child_age As Double
@@ -218,7 +218,7 @@ Partial Public Class Form1
     ''' label4 controls, and 4 is passed as the first fixed query argument. Every query must again
     ''' return at least one row.
     ''' </summary>
-    Private Sub subeme_chi_edu_mid_school_val4_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub subeme_chi_edu_mid_school_val4_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles subeme_chi_edu_mid_school_val4.Validated
         Dim child_school_year As Double
         Dim d2 As Integer
         Dim child_age As Double

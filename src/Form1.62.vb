@@ -9,7 +9,7 @@ Partial Public Class Form1
     ''' amounts, applies the education increase rate, stores both sets, then refreshes the child's
     ''' totals and the overall calculation.
     ''' </summary>
-    Private Sub subeme_chi_edu_mid_school_val5_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub subeme_chi_edu_mid_school_val5_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles subeme_chi_edu_mid_school_val5.Validated
         ' Commit the edit and save first, so the rows read back below include the amount just
         ' entered.
         Me.Eme_chi_edu_tbl2_5BindingSource.EndEdit()
@@ -200,7 +200,7 @@ Partial Public Class Form1
     ''' Same steps as the val5 handler, but for the tbl2_6 rows, and the totals query uses 6 instead
     ''' of 5.
     ''' </summary>
-    Private Sub subeme_chi_edu_mid_school_val6_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub subeme_chi_edu_mid_school_val6_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles subeme_chi_edu_mid_school_val6.Validated
         Me.Eme_chi_edu_tbl2_6BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
 

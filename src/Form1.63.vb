@@ -5,7 +5,7 @@ Partial Public Class Form1
     Friend WithEvents subeme_chi_edu_mid_school_val8 As System.Windows.Forms.TextBox
     Friend WithEvents subeme_chi_edu_mid_school_val7 As System.Windows.Forms.TextBox
 
-    Private Sub subeme_chi_edu_mid_school_val7_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub subeme_chi_edu_mid_school_val7_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles subeme_chi_edu_mid_school_val7.Validated
 
         Dim mid_val_row_avg As Double '一年間の金額：合計金額÷（在籍年齢の最終-今何年生＋１）
         Dim mid_val_up_row As Double '上昇時金額初年度
@@ -267,7 +267,7 @@ Partial Public Class Form1
     ''' This mirrors the handler above for the second child's controls and the query key 8. A change
     ''' to one handler must be repeated in the other.
     ''' </summary>
-    Private Sub subeme_chi_edu_mid_school_val8_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub subeme_chi_edu_mid_school_val8_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles subeme_chi_edu_mid_school_val8.Validated
 
         Dim mid_val_row_avg As Double '一年間の金額：合計金額÷（在籍年齢の最終-今何年生＋１）
         Dim mid_val_up_row As Double '上昇時金額初年度

@@ -16,7 +16,7 @@ Partial Public Class Form1
     ''' lookup below reads Item(0), so the plan, pattern, rise-rate and family-member queries must
     ''' each return a row or an exception is raised.
     ''' </summary>
-    Private Sub subeme_chi_edu_high_school_val2_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub subeme_chi_edu_high_school_val2_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles subeme_chi_edu_high_school_val2.Validated
         ' Commit the bound edit and save it first, so the GetData call below reads the row back
         ' from the database with the new cost in it.
         Eme_chi_edu_tbl2_2BindingSource.EndEdit()
@@ -247,7 +247,7 @@ Partial Public Class Form1
     ''' labels, and 3 in place of 2 in the totals query. A change to either calculation has to be
     ''' made in both.
     ''' </summary>
-    Private Sub subeme_chi_edu_high_school_val3_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub subeme_chi_edu_high_school_val3_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles subeme_chi_edu_high_school_val3.Validated
         Eme_chi_edu_tbl2_3BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
         Dim eme_chi_edu_tbl2_table As moneyDataSet.eme_chi_edu_tbl2_3DataTable

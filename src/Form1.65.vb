@@ -16,7 +16,7 @@ Partial Public Class Form1
     ''' values and totals, and starts the full recalculation. The entered text must convert with
     ''' CDbl.
     ''' </summary>
-    Private Sub subeme_chi_edu_high_school_val4_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub subeme_chi_edu_high_school_val4_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles subeme_chi_edu_high_school_val4.Validated
         ' EndEdit pushes the text box value into the bound row, and UpdateAll saves it. This runs
         ' before the reads below, so they see the stored row.
         Me.Eme_chi_edu_tbl2_4BindingSource.EndEdit()
@@ -197,7 +197,7 @@ Partial Public Class Form1
     ''' Same steps as the val4 handler, for subeme_chi_edu_high_school_val5, the tbl2_5 adapters and
     ''' the label5 controls.
     ''' </summary>
-    Private Sub subeme_chi_edu_high_school_val5_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub subeme_chi_edu_high_school_val5_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles subeme_chi_edu_high_school_val5.Validated
         Me.Eme_chi_edu_tbl2_5BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
 

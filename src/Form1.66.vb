@@ -4,7 +4,7 @@ Partial Public Class Form1
     Friend WithEvents subeme_chi_edu_high_school_val7 As System.Windows.Forms.TextBox
     Friend WithEvents subeme_chi_edu_high_school_val6 As System.Windows.Forms.TextBox
 
-    Private Sub subeme_chi_edu_high_school_val6_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub subeme_chi_edu_high_school_val6_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles subeme_chi_edu_high_school_val6.Validated
         ' Commits and saves the typed amount before the rows are re-read, so the reads below see
         ' the new value.
         Me.Eme_chi_edu_tbl2_6BindingSource.EndEdit()
@@ -182,7 +182,7 @@ Partial Public Class Form1
     ''' Runs the same steps as the slot 6 handler, bound to the tbl2_7 source, the val7 box and the
     ''' label7 labels. Keep both handlers in step when changing either.
     ''' </summary>
-    Private Sub subeme_chi_edu_high_school_val7_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub subeme_chi_edu_high_school_val7_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles subeme_chi_edu_high_school_val7.Validated
         Me.Eme_chi_edu_tbl2_7BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
         Dim childedudt As moneyDataSet.eme_chi_edu_tbl2_7DataTable

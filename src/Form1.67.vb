@@ -10,7 +10,7 @@ Partial Public Class Form1
     ''' Splits the edited high-school amount into per-year plain and increased costs, stores them,
     ''' then refreshes this child's education totals and the plan totals.
     ''' </summary>
-    Private Sub subeme_chi_edu_high_school_val8_Validated(sender As Object, e As EventArgs)
+    Private Sub subeme_chi_edu_high_school_val8_Validated(sender As Object, e As EventArgs) Handles subeme_chi_edu_high_school_val8.Validated
         ' The edit is committed and saved before anything is read back, so the reads below see the
         ' new amount.
         Me.Eme_chi_edu_tbl2_8BindingSource.EndEdit()

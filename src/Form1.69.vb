@@ -9,7 +9,7 @@ Partial Public Class Form1
     ''' the recalculation. Every Item(0) below expects at least one row and throws when the query
     ''' returns none.
     ''' </summary>
-    Private Sub subeme_chi_edu_college_school_val3_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub subeme_chi_edu_college_school_val3_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles subeme_chi_edu_college_school_val3.Validated
 
         ' Commit the edit and save it before any GetData call. The reads below go to the database,
         ' so without this they would see the value from before the edit.

@@ -17,7 +17,7 @@ Partial Public Class Form1
     Friend WithEvents Child_edu_tbl7TableAdapter As MONEY_BALANCE_PLANNING.moneyDataSetTableAdapters.child_edu_tbl7TableAdapter
     Friend WithEvents chi_edu_all_upval_label7 As System.Windows.Forms.Label
 
-    Private Sub chi_edu_ele_school_val7_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub chi_edu_ele_school_val7_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles chi_edu_ele_school_val7.Validated
 
         ' The pending edit is committed and saved first, so the reads below see the amount just
         ' entered.

@@ -9,7 +9,7 @@ Partial Public Class Form1
     ''' amounts, inflates each year by the education rate, saves both sets, then rebuilds the stored
     ''' subtotals and labels.
     ''' </summary>
-    Private Sub subeme_chi_edu_college_school_val4_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub subeme_chi_edu_college_school_val4_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles subeme_chi_edu_college_school_val4.Validated
         Eme_chi_edu_tbl2_4BindingSource.EndEdit()
         ' The pending edit must be committed and saved before the reads below, or GetData would
         ' return the row without the value just typed.

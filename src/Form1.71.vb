@@ -10,7 +10,7 @@ Partial Public Class Form1
     ''' After the university amount is validated, this saves it, splits it into yearly costs,
     ''' applies the yearly increase, stores the results and refreshes the education totals.
     ''' </summary>
-    Private Sub subeme_chi_edu_college_school_val5_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub subeme_chi_edu_college_school_val5_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles subeme_chi_edu_college_school_val5.Validated
         ' The pending edit is committed and saved first, so the rows read back below carry the new
         ' amount.
         Eme_chi_edu_tbl2_5BindingSource.EndEdit()

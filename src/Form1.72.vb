@@ -10,7 +10,7 @@ Partial Public Class Form1
     ''' the total over the study years, saves plain and inflated yearly amounts, then refreshes the
     ''' totals and the plan calculations.
     ''' </summary>
-    Private Sub subeme_chi_edu_college_school_val6_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub subeme_chi_edu_college_school_val6_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles subeme_chi_edu_college_school_val6.Validated
 
 
         ' The edit is committed and saved before any reading so the queries below see the new

@@ -16,7 +16,7 @@ Partial Public Class Form1
     ''' years, projects each year with education inflation, and stores both sets plus the totals.
     ''' Nothing past the save is recalculated when no edu_mst row matches the key.
     ''' </summary>
-    Private Sub subeme_chi_edu_college_school_val7_Validated(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub subeme_chi_edu_college_school_val7_Validated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles subeme_chi_edu_college_school_val7.Validated
         Dim ay As String
         Dim as1 As Double
 

@@ -3,7 +3,7 @@ Imports System.Data.SqlServerCe
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Private Sub subeme_chi_edu_college_school_val8_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub subeme_chi_edu_college_school_val8_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles subeme_chi_edu_college_school_val8.Validated
         Dim uni_val_year1 As Double  '大学金額1年目
         Dim uni_val_year2 As Double  '大学金額2年目
         Dim uni_val_year3 As Double  '大学金額3年目
@@ -368,7 +368,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub subeme_child_mar_datalist_CellBeginEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellCancelEventArgs)
+    Private Sub subeme_child_mar_datalist_CellBeginEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellCancelEventArgs) Handles subeme_child_mar_datalist.CellBeginEdit
 
         '行数が上限以上の場合
         If subeme_child_mar_datalist.RowCount >= 7 _
@@ -434,14 +434,14 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub subeme_child_mar_datalist_DefaultValuesNeeded(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs)
+    Private Sub subeme_child_mar_datalist_DefaultValuesNeeded(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles subeme_child_mar_datalist.DefaultValuesNeeded
         e.Row.Cells("subemechildmar_family_no_colum").Value = plan_sel_family_no.Text
         e.Row.Cells("subemechildmar_fami_pat_no_colum").Value = sel_fami_pat_no.Text
         ' The same 2 that is passed to hope_aid_year_up, so rows added here match that update.
         e.Row.Cells("subemechildmar_emergency_pat_no_colum").Value = 2
     End Sub
 
-    Private Sub subeme_child_mar_datalist_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub subeme_child_mar_datalist_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles subeme_child_mar_datalist.CellEnter
         Dim ime_col() As Integer = {1, 2, 3}
         obj.RSet(subeme_child_mar_datalist, ime_col) 'IME表示対応
         ' Column 0 gets Hiragana input. Columns 1 to 3, the same ones listed in ime_col, get the

@@ -31,7 +31,7 @@ Partial Public Class Form1
     Friend WithEvents maininchouse_fami_pat_no_colum As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents maininchouse_emergency_pat_no_colum As System.Windows.Forms.DataGridViewTextBoxColumn
 
-    Private Sub subeme_child_mar_datalist_CellValidating(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellValidatingEventArgs)
+    Private Sub subeme_child_mar_datalist_CellValidating(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellValidatingEventArgs) Handles subeme_child_mar_datalist.CellValidating
 
         Dim Emeid As String
 
@@ -711,7 +711,7 @@ Partial Public Class Form1
         maininc_house_all_panels.AutoScrollPosition = New Point(dirtyCellRect.X, dirtyCellRect.Y)
     End Sub
 
-    Private Sub maininc_house_datalist_CellBeginEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellCancelEventArgs)
+    Private Sub maininc_house_datalist_CellBeginEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellCancelEventArgs) Handles maininc_house_datalist.CellBeginEdit
         Dim kodo_datagrid As DataGridView
 
         kodo_datagrid = CType(sender, DataGridView)
@@ -744,7 +744,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub maininc_house_datalist_DefaultValuesNeeded(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs)
+    Private Sub maininc_house_datalist_DefaultValuesNeeded(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles maininc_house_datalist.DefaultValuesNeeded
         ' New rows take the current family and pattern numbers so that the Fill calls, which load
         ' by those two values, include them.
         e.Row.Cells("maininchouse_family_no_colum").Value = plan_sel_family_no.Text

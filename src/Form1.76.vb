@@ -15,7 +15,7 @@ Partial Public Class Form1
     Friend WithEvents maininchouse_realestateno_colum As System.Windows.Forms.DataGridViewComboBoxColumn
 
     'マイ収入 副セル処理
-    Private Sub maininc_house_datalist_CellEnter(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub maininc_house_datalist_CellEnter(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles maininc_house_datalist.CellEnter
         ' These numbers are column positions, as are the Case numbers below. If columns are
         ' reordered or inserted, both must be changed together.
         Dim rset_cells() As Integer = {1, 2, 3, 6, 10, 11, 13, 14, 16, 17, 18, 19, 20, 21}
@@ -75,7 +75,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub maininc_house_datalist_CellValidating(ByVal sender As System.Object, _
-    ByVal e As System.Windows.Forms.DataGridViewCellValidatingEventArgs)
+    ByVal e As System.Windows.Forms.DataGridViewCellValidatingEventArgs) Handles maininc_house_datalist.CellValidating
 
         Dim dgv As DataGridView = CType(sender, DataGridView)
         Dim x_str As String
@@ -158,7 +158,7 @@ Partial Public Class Form1
     End Sub
 
     '耐久消費財CellBeginEdit
-    Private Sub maininc_durable_goods_datalist_CellBeginEdit(sender As Object, e As System.Windows.Forms.DataGridViewCellCancelEventArgs)
+    Private Sub maininc_durable_goods_datalist_CellBeginEdit(sender As Object, e As System.Windows.Forms.DataGridViewCellCancelEventArgs) Handles maininc_durable_goods_datalist.CellBeginEdit
         ' The grid keeps a blank new row at the end. So 10 saved rows give a RowCount of 11, and
         ' editing the 11th row (index 10) is cancelled.
         If maininc_durable_goods_datalist.RowCount >= 11 And e.RowIndex >= 10 Then
@@ -284,7 +284,7 @@ Partial Public Class Form1
     End Sub
 
     '耐久消費財行追加前に初期値を埋め込み
-    Private Sub maininc_durable_goods_datalist_DefaultValuesNeeded(sender As Object, e As DataGridViewRowEventArgs)
+    Private Sub maininc_durable_goods_datalist_DefaultValuesNeeded(sender As Object, e As DataGridViewRowEventArgs) Handles maininc_durable_goods_datalist.DefaultValuesNeeded
 
         ' These key values tie the new row to the selected family and patient before it is saved.
         e.Row.Cells("mainincdurablegoods_family_no_colum").Value = plan_sel_family_no.Text
@@ -295,7 +295,7 @@ Partial Public Class Form1
     End Sub
 
     '耐久消費財副にセル処理
-    Private Sub maininc_durable_goods_datalist_CellEnter(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub maininc_durable_goods_datalist_CellEnter(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles maininc_durable_goods_datalist.CellEnter
 
         ' These are column positions in the durable-goods grid and must follow its column order.
         Dim rset_cells() As Integer = {1, 2, 3, 4, 5}

@@ -4,7 +4,7 @@ Imports Microsoft.Office.Interop
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Private Sub maininc_durable_goods_datalist_CellValidating(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellValidatingEventArgs)
+    Private Sub maininc_durable_goods_datalist_CellValidating(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellValidatingEventArgs) Handles maininc_durable_goods_datalist.CellValidating
         Dim dgv As DataGridView = DirectCast(sender, DataGridView)
         ' A combo-box cell only accepts values in its item list, so typed text is added to the
         ' list first and then stored in the cell.
@@ -40,7 +40,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub maininc_leisure_datalist_CellBeginEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellCancelEventArgs)
+    Private Sub maininc_leisure_datalist_CellBeginEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellCancelEventArgs) Handles maininc_leisure_datalist.CellBeginEdit
         ' Only 8 data rows are allowed (indexes 0–7). When the grid already shows 9 rows, editing
         ' row index 8 is cancelled.
         If maininc_leisure_datalist.RowCount >= 9 And e.RowIndex >= 8 Then
@@ -139,7 +139,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub maininc_leisure_datalist_DefaultValuesNeeded(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs)
+    Private Sub maininc_leisure_datalist_DefaultValuesNeeded(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles maininc_leisure_datalist.DefaultValuesNeeded
         ' New rows take their key columns from the current family and pattern selection, and
         ' emergency_pat_no is always 3.
         e.Row.Cells("mainincleisure_family_no_colum").Value = Me.plan_sel_family_no.Text
@@ -148,7 +148,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub maininc_leisure_datalist_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub maininc_leisure_datalist_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles maininc_leisure_datalist.CellEnter
         Dim integers() As Integer = {1, 2, 3, 4, 5}
         Call obj.RSet(maininc_leisure_datalist, integers)
         Select Case e.ColumnIndex
@@ -262,14 +262,14 @@ Partial Public Class Form1
     ''' New rows take their key columns from the current selection, with emergency_pat_no fixed at
     ''' 3.
     ''' </summary>
-    Private Sub maininc_second_life_datalist_DefaultValuesNeeded(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs)
+    Private Sub maininc_second_life_datalist_DefaultValuesNeeded(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles maininc_second_life_datalist.DefaultValuesNeeded
         e.Row.Cells("mainincsecondlife_family_no_colum").Value = Me.plan_sel_family_no.Text
         e.Row.Cells("mainincsecondlife_fami_pat_no_colum").Value = Me.sel_fami_pat_no.Text
         e.Row.Cells("mainincsecondlife_emergency_pat_no_colum").Value = 3
 
     End Sub
 
-    Private Sub maininc_second_life_datalist_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub maininc_second_life_datalist_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles maininc_second_life_datalist.CellEnter
         Dim integers() As Integer = {0, 1}
         Call obj.RSet(maininc_second_life_datalist, integers)
         Select Case e.ColumnIndex
@@ -283,7 +283,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Both columns are numeric, and blank input is accepted without a check.
     ''' </summary>
-    Private Sub maininc_second_life_datalist_CellValidating(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellValidatingEventArgs)
+    Private Sub maininc_second_life_datalist_CellValidating(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellValidatingEventArgs) Handles maininc_second_life_datalist.CellValidating
         Dim rtn As String
         rtn = e.FormattedValue.ToString()
         '空白なら戻る
@@ -299,7 +299,7 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub maininc_durable_goods_chg_combo_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maininc_durable_goods_chg_combo_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles maininc_durable_goods_chg_combo.Leave
         ' Validate pushes the control's pending value into its binding so that EndEdit and
         ' UpdateAll save it.
         Me.Validate()
@@ -308,53 +308,53 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub maininc_durable_goods_chg_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maininc_durable_goods_chg_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles maininc_durable_goods_chg.Leave
         Me.Validate()
         Me.Emergencypattbl2BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
 
     End Sub
 
-    Private Sub maininc_leisure_chg_combo_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maininc_leisure_chg_combo_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles maininc_leisure_chg_combo.Leave
         Me.Validate()
         Me.Emergencypattbl2BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
 
     End Sub
 
-    Private Sub maininc_leisure_chg_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maininc_leisure_chg_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles maininc_leisure_chg.Leave
         Me.Validate()
         Me.Emergencypattbl2BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
 
     End Sub
 
-    Private Sub maininc_second_life_chg_combo_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maininc_second_life_chg_combo_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles maininc_second_life_chg_combo.Leave
         Me.Validate()
         Me.Emergencypattbl2BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
 
     End Sub
 
-    Private Sub maininc_second_life_chg_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maininc_second_life_chg_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles maininc_second_life_chg.Leave
         Me.Validate()
         Me.Emergencypattbl2BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
 
     End Sub
 
-    Private Sub maininc_arrd_found_combo_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maininc_arrd_found_combo_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles maininc_arrd_found_combo.Leave
         Me.Validate()
         Me.Arrdfoundtbl2BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
     End Sub
-    Private Sub maininc_arrd_found_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maininc_arrd_found_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles maininc_arrd_found.Validated
         Me.Validate()
         Me.Arrdfoundtbl2BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
     End Sub
 
-    Private Sub maininc_arrd_found_c1_combo_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maininc_arrd_found_c1_combo_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles maininc_arrd_found_c1_combo.Leave
         Me.Validate()
         Me.Arrdfoundtbl2BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
@@ -362,7 +362,7 @@ Partial Public Class Form1
         Call arrd_list_calcs()
     End Sub
 
-    Private Sub maininc_arrd_found_c1_bef_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maininc_arrd_found_c1_bef_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles maininc_arrd_found_c1_bef.Validated
         Me.Validate()
         Me.Arrdfoundtbl2BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)

@@ -19,7 +19,7 @@ Partial Public Class Form1
     ''' DataSet, and UpdateAll writes it to the database. Without EndEdit the edit stays pending and
     ''' is not saved. Only this handler also reruns arrd_list_calcs.
     ''' </summary>
-    Private Sub maininc_arrd_found_c1_aft_Validated(sender As System.Object, e As System.EventArgs)
+    Private Sub maininc_arrd_found_c1_aft_Validated(sender As System.Object, e As System.EventArgs) Handles maininc_arrd_found_c1_aft.Validated
         Me.Validate()
         Me.Arrdfoundtbl2BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
@@ -27,19 +27,19 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub maininc_arrd_found_c1_all_Leave(sender As System.Object, e As System.EventArgs)
+    Private Sub maininc_arrd_found_c1_all_Leave(sender As System.Object, e As System.EventArgs) Handles maininc_arrd_found_c1_all.Leave
         Me.Validate()
         Me.Arrdfoundtbl2BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
     End Sub
 
-    Private Sub maininc_arrd_found_c2_combo_Leave(sender As System.Object, e As System.EventArgs)
+    Private Sub maininc_arrd_found_c2_combo_Leave(sender As System.Object, e As System.EventArgs) Handles maininc_arrd_found_c2_combo.Leave
         Me.Validate()
         Me.Arrdfoundtbl2BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
     End Sub
 
-    Private Sub maininc_arrd_found_c2_Validated(sender As System.Object, e As System.EventArgs)
+    Private Sub maininc_arrd_found_c2_Validated(sender As System.Object, e As System.EventArgs) Handles maininc_arrd_found_c2.Validated
         Me.Validate()
         Me.Arrdfoundtbl2BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
@@ -49,7 +49,7 @@ Partial Public Class Form1
     ''' Opens the reference PDF through its file association. WaitForExit blocks this form until
     ''' that process ends.
     ''' </summary>
-    Private Sub maininc_chi_edu_school_test_val_btn1_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub maininc_chi_edu_school_test_val_btn1_Click(sender As System.Object, e As System.EventArgs) Handles maininc_chi_edu_school_test_val_btn1.Click
 
         Dim i As New ProcessStartInfo
 
@@ -91,22 +91,14 @@ Partial Public Class Form1
     ''' All five detail buttons open Form8 with the same values. The fields are set before
     ''' ShowDialog, so the dialog sees them when it opens, and this form waits until it closes.
     ''' </summary>
-    Private Sub maininc_chi_edu_kind_val_det_btn1_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub maininc_chi_edu_kind_val_det_btn1_Click(sender As System.Object, e As System.EventArgs) Handles maininc_chi_edu_kind_val_det_btn1.Click
         Form8.family_no_text.Text = plan_sel_family_no.Text
         Form8.fami_pat_no_text.Text = sel_fami_pat_no.Text
         Form8.edu_type.Text = 1
         Form8.status_type.Text = 3
         Form8.ShowDialog()
     End Sub
-    Private Sub maininc_chi_edu_ele_val_det_btn1_Click(sender As System.Object, e As System.EventArgs)
-        Form8.family_no_text.Text = plan_sel_family_no.Text
-        Form8.fami_pat_no_text.Text = sel_fami_pat_no.Text
-        Form8.edu_type.Text = 1
-        Form8.status_type.Text = 3
-        Form8.ShowDialog()
-    End Sub
-
-    Private Sub maininc_chi_edu_mid_val_det_btn1_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub maininc_chi_edu_ele_val_det_btn1_Click(sender As System.Object, e As System.EventArgs) Handles maininc_chi_edu_ele_val_det_btn1.Click
         Form8.family_no_text.Text = plan_sel_family_no.Text
         Form8.fami_pat_no_text.Text = sel_fami_pat_no.Text
         Form8.edu_type.Text = 1
@@ -114,7 +106,7 @@ Partial Public Class Form1
         Form8.ShowDialog()
     End Sub
 
-    Private Sub maininc_chi_edu_high_val_det_btn1_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub maininc_chi_edu_mid_val_det_btn1_Click(sender As System.Object, e As System.EventArgs) Handles maininc_chi_edu_mid_val_det_btn1.Click
         Form8.family_no_text.Text = plan_sel_family_no.Text
         Form8.fami_pat_no_text.Text = sel_fami_pat_no.Text
         Form8.edu_type.Text = 1
@@ -122,7 +114,15 @@ Partial Public Class Form1
         Form8.ShowDialog()
     End Sub
 
-    Private Sub maininc_chi_edu_college_val_det_btn1_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub maininc_chi_edu_high_val_det_btn1_Click(sender As System.Object, e As System.EventArgs) Handles maininc_chi_edu_high_val_det_btn1.Click
+        Form8.family_no_text.Text = plan_sel_family_no.Text
+        Form8.fami_pat_no_text.Text = sel_fami_pat_no.Text
+        Form8.edu_type.Text = 1
+        Form8.status_type.Text = 3
+        Form8.ShowDialog()
+    End Sub
+
+    Private Sub maininc_chi_edu_college_val_det_btn1_Click(sender As System.Object, e As System.EventArgs) Handles maininc_chi_edu_college_val_det_btn1.Click
         Form8.family_no_text.Text = plan_sel_family_no.Text
         Form8.fami_pat_no_text.Text = sel_fami_pat_no.Text
         Form8.edu_type.Text = 1
@@ -140,47 +140,47 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub maininc_chi_edu_kind_school_mno1_Leave(sender As System.Object, e As System.EventArgs)
+    Private Sub maininc_chi_edu_kind_school_mno1_Leave(sender As System.Object, e As System.EventArgs) Handles maininc_chi_edu_kind_school_mno1.Leave
         Me.Validate()
         Me.Eme_chi_edu_tbl3_1BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
     End Sub
 
-    Private Sub maininc_chi_edu_ele_school_mno1_Leave(sender As System.Object, e As System.EventArgs)
+    Private Sub maininc_chi_edu_ele_school_mno1_Leave(sender As System.Object, e As System.EventArgs) Handles maininc_chi_edu_ele_school_mno1.Leave
         Me.Validate()
         Me.Eme_chi_edu_tbl3_1BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
     End Sub
 
-    Private Sub maininc_chi_edu_mid_school_mno1_Leave(sender As System.Object, e As System.EventArgs)
+    Private Sub maininc_chi_edu_mid_school_mno1_Leave(sender As System.Object, e As System.EventArgs) Handles maininc_chi_edu_mid_school_mno1.Leave
         Me.Validate()
         Me.Eme_chi_edu_tbl3_1BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
     End Sub
-    Private Sub maininc_chi_edu_high_school_mno1_Leave(sender As System.Object, e As System.EventArgs)
+    Private Sub maininc_chi_edu_high_school_mno1_Leave(sender As System.Object, e As System.EventArgs) Handles maininc_chi_edu_high_school_mno1.Leave
         Me.Validate()
         Me.Eme_chi_edu_tbl3_1BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
     End Sub
-    Private Sub maininc_chi_edu_college_mno1_Leave(sender As System.Object, e As System.EventArgs)
-        Me.Validate()
-        Me.Eme_chi_edu_tbl3_1BindingSource.EndEdit()
-        Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
-    End Sub
-
-    Private Sub maininc_chi_edu_study_mno1_Leave(sender As System.Object, e As System.EventArgs)
+    Private Sub maininc_chi_edu_college_mno1_Leave(sender As System.Object, e As System.EventArgs) Handles maininc_chi_edu_college_mno1.Leave
         Me.Validate()
         Me.Eme_chi_edu_tbl3_1BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
     End Sub
 
-    Private Sub maininc_chi_edu_area_mno1_Leave(sender As System.Object, e As System.EventArgs)
+    Private Sub maininc_chi_edu_study_mno1_Leave(sender As System.Object, e As System.EventArgs) Handles maininc_chi_edu_study_mno1.Leave
         Me.Validate()
         Me.Eme_chi_edu_tbl3_1BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
     End Sub
 
-    Private Sub maininc_chi_edu_kind_school_val1_Validated(sender As System.Object, e As System.EventArgs)
+    Private Sub maininc_chi_edu_area_mno1_Leave(sender As System.Object, e As System.EventArgs) Handles maininc_chi_edu_area_mno1.Leave
+        Me.Validate()
+        Me.Eme_chi_edu_tbl3_1BindingSource.EndEdit()
+        Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
+    End Sub
+
+    Private Sub maininc_chi_edu_kind_school_val1_Validated(sender As System.Object, e As System.EventArgs) Handles maininc_chi_edu_kind_school_val1.Validated
     End Sub
 
     ''' <summary>
@@ -189,7 +189,7 @@ Partial Public Class Form1
     ''' re-totals every education row and shows the sums. Nothing is computed or stored when the
     ''' edu_mst lookup returns no row.
     ''' </summary>
-    Private Sub maininc_chi_edu_ele_school_val1_Validated(sender As System.Object, e As System.EventArgs)
+    Private Sub maininc_chi_edu_ele_school_val1_Validated(sender As System.Object, e As System.EventArgs) Handles maininc_chi_edu_ele_school_val1.Validated
 
         Dim ele_kikan_val1 As Double
         Dim ele_kikan_val2 As Double

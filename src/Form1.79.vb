@@ -9,7 +9,7 @@ Partial Public Class Form1
     ''' Recomputes the three middle school years from the entered amount, saves them, then refreshes
     ''' the child's education totals.
     ''' </summary>
-    Private Sub maininc_chi_edu_mid_school_val1_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maininc_chi_edu_mid_school_val1_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles maininc_chi_edu_mid_school_val1.Validated
 
         ' Commits pending edits and saves them first, because the GetData calls below query the
         ' database, not this DataSet.
@@ -231,7 +231,7 @@ Partial Public Class Form1
     ''' Follows the same steps as the middle school handler, for high school. Only 大学 zeroes the
     ''' figures, 中学校 counts as not yet enrolled, and the first-year offset is 16 minus minyear.
     ''' </summary>
-    Private Sub maininc_chi_edu_high_school_val1_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maininc_chi_edu_high_school_val1_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles maininc_chi_edu_high_school_val1.Validated
 
         Me.Eme_chi_edu_tbl3_1BindingSource.EndEdit()
 

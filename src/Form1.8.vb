@@ -17,7 +17,7 @@ Partial Public Class Form1
     ''' growth-adjusted values. It then stores and shows the child's overall totals and hands off to
     ''' the overall education calculation.
     ''' </summary>
-    Private Sub chi_edu_ele_school_val8_Validated(sender As Object, e As EventArgs)   '小学校
+    Private Sub chi_edu_ele_school_val8_Validated(sender As Object, e As EventArgs) Handles chi_edu_ele_school_val8.Validated   '小学校
 
         ' This commits the bound edit and saves it before any reload, so the rows read below, and
         ' the stage totals summed at the end, already include the new elementary total.
@@ -281,7 +281,7 @@ Partial Public Class Form1
     ''' Follows the same steps as the elementary handler, but for the three junior-high years. The
     ''' differences are in which statuses count as finished and in the entry offset.
     ''' </summary>
-    Private Sub chi_edu_mid_school_val2_Validated(sender As Object, e As EventArgs)  '中学校
+    Private Sub chi_edu_mid_school_val2_Validated(sender As Object, e As EventArgs) Handles chi_edu_mid_school_val2.Validated  '中学校
 
         ' The save must come before the reload, as in the elementary handler, so the new
         ' junior-high total is part of the stage sum.

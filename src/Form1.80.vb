@@ -12,7 +12,7 @@ Imports System.Windows.Forms.Form
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Private Sub maininc_chi_edu_college_school_val1_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maininc_chi_edu_college_school_val1_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles maininc_chi_edu_college_school_val1.Validated
         ' The edit is committed and saved before the queries below. Those queries read from the
         ' database rather than from MoneyDataSet, so they see the value just entered.
         eme_chi_edu_tbl3_1BindingSource.EndEdit()
@@ -342,7 +342,7 @@ Partial Public Class Form1
     ''' The handlers btn2 through btn8 all open the same reference PDF under apPath\report. The file
     ''' name is passed to the shell, which opens it with the associated application.
     ''' </summary>
-    Private Sub maininc_chi_edu_school_test_val_btn2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub maininc_chi_edu_school_test_val_btn2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles maininc_chi_edu_school_test_val_btn2.Click
         Dim p As New System.Diagnostics.ProcessStartInfo
         Dim proc As New System.Diagnostics.Process
         Dim al As New ArrayList
@@ -368,7 +368,7 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub maininc_chi_edu_school_test_val_btn3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub maininc_chi_edu_school_test_val_btn3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles maininc_chi_edu_school_test_val_btn3.Click
         Dim p As New System.Diagnostics.ProcessStartInfo
         Dim proc As New System.Diagnostics.Process
         Dim al As New ArrayList
@@ -392,7 +392,7 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub maininc_chi_edu_school_test_val_btn4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub maininc_chi_edu_school_test_val_btn4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles maininc_chi_edu_school_test_val_btn4.Click
         Dim p As New System.Diagnostics.ProcessStartInfo
         Dim proc As New System.Diagnostics.Process
         Dim al As New ArrayList
@@ -416,7 +416,7 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub maininc_chi_edu_school_test_val_btn5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub maininc_chi_edu_school_test_val_btn5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles maininc_chi_edu_school_test_val_btn5.Click
         Dim p As New System.Diagnostics.ProcessStartInfo
         Dim proc As New System.Diagnostics.Process
         Dim al As New ArrayList
@@ -440,7 +440,7 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub maininc_chi_edu_school_test_val_btn6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub maininc_chi_edu_school_test_val_btn6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles maininc_chi_edu_school_test_val_btn6.Click
         Dim p As New System.Diagnostics.ProcessStartInfo
         Dim proc As New System.Diagnostics.Process
         Dim al As New ArrayList
@@ -464,7 +464,7 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub maininc_chi_edu_school_test_val_btn7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub maininc_chi_edu_school_test_val_btn7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles maininc_chi_edu_school_test_val_btn7.Click
         Dim p As New System.Diagnostics.ProcessStartInfo
         Dim proc As New System.Diagnostics.Process
         Dim al As New ArrayList
@@ -488,7 +488,7 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub maininc_chi_edu_school_test_val_btn8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub maininc_chi_edu_school_test_val_btn8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles maininc_chi_edu_school_test_val_btn8.Click
         Dim p As New System.Diagnostics.ProcessStartInfo
         Dim proc As New System.Diagnostics.Process
         Dim al As New ArrayList

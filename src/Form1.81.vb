@@ -19,315 +19,315 @@ Partial Public Class Form1
     ''' The same three steps repeat in every Leave handler below, each on the binding source that
     ''' matches its field's number suffix.
     ''' </summary>
-    Private Sub maininc_chi_edu_mid_school_mno3_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maininc_chi_edu_mid_school_mno3_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles maininc_chi_edu_mid_school_mno3.Leave
         Me.Validate()
         Me.Eme_chi_edu_tbl3_3BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
 
     End Sub
 
-    Private Sub maininc_chi_edu_high_school_mno3_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maininc_chi_edu_high_school_mno3_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles maininc_chi_edu_high_school_mno3.Leave
         Me.Validate()
         Me.Eme_chi_edu_tbl3_3BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
 
     End Sub
 
-    Private Sub maininc_chi_edu_college_mno3_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maininc_chi_edu_college_mno3_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles maininc_chi_edu_college_mno3.Leave
         Me.Validate()
         Me.Eme_chi_edu_tbl3_3BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
 
     End Sub
 
-    Private Sub maininc_chi_edu_study_mno3_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maininc_chi_edu_study_mno3_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles maininc_chi_edu_study_mno3.Leave
         Me.Validate()
         Me.Eme_chi_edu_tbl3_3BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
 
     End Sub
 
-    Private Sub maininc_chi_edu_area_mno3_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maininc_chi_edu_area_mno3_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles maininc_chi_edu_area_mno3.Leave
         Me.Validate()
         Me.Eme_chi_edu_tbl3_3BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
 
     End Sub
 
-    Private Sub maininc_chi_edu_kind_school_mno4_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maininc_chi_edu_kind_school_mno4_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles maininc_chi_edu_kind_school_mno4.Leave
         Me.Validate()
         Me.Eme_chi_edu_tbl3_4BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
 
     End Sub
 
-    Private Sub maininc_chi_edu_ele_school_mno4_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maininc_chi_edu_ele_school_mno4_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles maininc_chi_edu_ele_school_mno4.Leave
         Me.Validate()
         Me.Eme_chi_edu_tbl3_4BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
 
     End Sub
 
-    Private Sub maininc_chi_edu_mid_school_mno4_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maininc_chi_edu_mid_school_mno4_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles maininc_chi_edu_mid_school_mno4.Leave
         Me.Validate()
         Me.Eme_chi_edu_tbl3_4BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
 
     End Sub
 
-    Private Sub maininc_chi_edu_high_school_mno4_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maininc_chi_edu_high_school_mno4_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles maininc_chi_edu_high_school_mno4.Leave
         Me.Validate()
         Me.Eme_chi_edu_tbl3_4BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
 
     End Sub
 
-    Private Sub maininc_chi_edu_college_mno4_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maininc_chi_edu_college_mno4_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles maininc_chi_edu_college_mno4.Leave
         Me.Validate()
         Me.Eme_chi_edu_tbl3_4BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
 
     End Sub
 
-    Private Sub maininc_chi_edu_study_mno4_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maininc_chi_edu_study_mno4_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles maininc_chi_edu_study_mno4.Leave
         Me.Validate()
         Me.Eme_chi_edu_tbl3_4BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
 
     End Sub
 
-    Private Sub maininc_chi_edu_area_mno4_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maininc_chi_edu_area_mno4_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles maininc_chi_edu_area_mno4.Leave
         Me.Validate()
         Me.Eme_chi_edu_tbl3_4BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
 
     End Sub
 
-    Private Sub maininc_chi_edu_kind_school_mno5_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maininc_chi_edu_kind_school_mno5_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles maininc_chi_edu_kind_school_mno5.Leave
         Me.Validate()
         Me.Eme_chi_edu_tbl3_5BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
 
     End Sub
 
-    Private Sub maininc_chi_edu_ele_school_mno5_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maininc_chi_edu_ele_school_mno5_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles maininc_chi_edu_ele_school_mno5.Leave
         Me.Validate()
         Me.Eme_chi_edu_tbl3_5BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
 
     End Sub
 
-    Private Sub maininc_chi_edu_mid_school_mno5_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maininc_chi_edu_mid_school_mno5_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles maininc_chi_edu_mid_school_mno5.Leave
         Me.Validate()
         Me.Eme_chi_edu_tbl3_5BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
 
     End Sub
 
-    Private Sub maininc_chi_edu_high_school_mno5_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maininc_chi_edu_high_school_mno5_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles maininc_chi_edu_high_school_mno5.Leave
         Me.Validate()
         Me.Eme_chi_edu_tbl3_5BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
 
     End Sub
 
-    Private Sub maininc_chi_edu_college_mno5_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maininc_chi_edu_college_mno5_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles maininc_chi_edu_college_mno5.Leave
         Me.Validate()
         Me.Eme_chi_edu_tbl3_5BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
 
     End Sub
 
-    Private Sub maininc_chi_edu_study_mno5_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maininc_chi_edu_study_mno5_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles maininc_chi_edu_study_mno5.Leave
         Me.Validate()
         Me.Eme_chi_edu_tbl3_5BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
 
     End Sub
 
-    Private Sub maininc_chi_edu_area_mno5_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maininc_chi_edu_area_mno5_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles maininc_chi_edu_area_mno5.Leave
         Me.Validate()
         Me.Eme_chi_edu_tbl3_5BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
 
     End Sub
 
-    Private Sub maininc_chi_edu_kind_school_mno6_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maininc_chi_edu_kind_school_mno6_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles maininc_chi_edu_kind_school_mno6.Leave
         Me.Validate()
         Me.Eme_chi_edu_tbl3_6BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
 
     End Sub
 
-    Private Sub maininc_chi_edu_ele_school_mno6_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maininc_chi_edu_ele_school_mno6_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles maininc_chi_edu_ele_school_mno6.Leave
         Me.Validate()
         Me.Eme_chi_edu_tbl3_6BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
 
     End Sub
 
-    Private Sub maininc_chi_edu_mid_school_mno6_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maininc_chi_edu_mid_school_mno6_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles maininc_chi_edu_mid_school_mno6.Leave
         Me.Validate()
         Me.Eme_chi_edu_tbl3_6BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
 
     End Sub
 
-    Private Sub maininc_chi_edu_high_school_mno6_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maininc_chi_edu_high_school_mno6_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles maininc_chi_edu_high_school_mno6.Leave
         Me.Validate()
         Me.Eme_chi_edu_tbl3_6BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
 
     End Sub
 
-    Private Sub maininc_chi_edu_college_mno6_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maininc_chi_edu_college_mno6_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles maininc_chi_edu_college_mno6.Leave
         Me.Validate()
         Me.Eme_chi_edu_tbl3_6BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
 
     End Sub
 
-    Private Sub maininc_chi_edu_study_mno6_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maininc_chi_edu_study_mno6_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles maininc_chi_edu_study_mno6.Leave
         Me.Validate()
         Me.Eme_chi_edu_tbl3_6BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
 
     End Sub
 
-    Private Sub maininc_chi_edu_area_mno6_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maininc_chi_edu_area_mno6_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles maininc_chi_edu_area_mno6.Leave
         Me.Validate()
         Me.Eme_chi_edu_tbl3_6BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
 
     End Sub
 
-    Private Sub maininc_chi_edu_kind_school_mno7_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maininc_chi_edu_kind_school_mno7_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles maininc_chi_edu_kind_school_mno7.Leave
         Me.Validate()
         Me.Eme_chi_edu_tbl3_7BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
 
     End Sub
 
-    Private Sub maininc_chi_edu_ele_school_mno7_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maininc_chi_edu_ele_school_mno7_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles maininc_chi_edu_ele_school_mno7.Leave
         Me.Validate()
         Me.Eme_chi_edu_tbl3_7BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
 
     End Sub
 
-    Private Sub maininc_chi_edu_mid_school_mno7_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maininc_chi_edu_mid_school_mno7_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles maininc_chi_edu_mid_school_mno7.Leave
         Me.Validate()
         Me.Eme_chi_edu_tbl3_7BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
 
     End Sub
 
-    Private Sub maininc_chi_edu_high_school_mno7_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maininc_chi_edu_high_school_mno7_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles maininc_chi_edu_high_school_mno7.Leave
         Me.Validate()
         Me.Eme_chi_edu_tbl3_7BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
 
     End Sub
 
-    Private Sub maininc_chi_edu_college_mno7_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maininc_chi_edu_college_mno7_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles maininc_chi_edu_college_mno7.Leave
         Me.Validate()
         Me.Eme_chi_edu_tbl3_7BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
 
     End Sub
 
-    Private Sub maininc_chi_edu_study_mno7_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maininc_chi_edu_study_mno7_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles maininc_chi_edu_study_mno7.Leave
         Me.Validate()
         Me.Eme_chi_edu_tbl3_7BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
 
     End Sub
 
-    Private Sub maininc_chi_edu_area_mno7_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maininc_chi_edu_area_mno7_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles maininc_chi_edu_area_mno7.Leave
         Me.Validate()
         Me.Eme_chi_edu_tbl3_7BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
 
     End Sub
 
-    Private Sub maininc_chi_edu_kind_school_mno8_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maininc_chi_edu_kind_school_mno8_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles maininc_chi_edu_kind_school_mno8.Leave
         Me.Validate()
         Me.Eme_chi_edu_tbl3_8BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
 
     End Sub
 
-    Private Sub maininc_chi_edu_ele_school_mno8_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maininc_chi_edu_ele_school_mno8_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles maininc_chi_edu_ele_school_mno8.Leave
         Me.Validate()
         Me.Eme_chi_edu_tbl3_8BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
 
     End Sub
 
-    Private Sub maininc_chi_edu_mid_school_mno8_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maininc_chi_edu_mid_school_mno8_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles maininc_chi_edu_mid_school_mno8.Leave
         Me.Validate()
         Me.Eme_chi_edu_tbl3_8BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
 
     End Sub
 
-    Private Sub maininc_chi_edu_high_school_mno8_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maininc_chi_edu_high_school_mno8_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles maininc_chi_edu_high_school_mno8.Leave
         Me.Validate()
         Me.Eme_chi_edu_tbl3_8BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
 
     End Sub
 
-    Private Sub maininc_chi_edu_college_mno8_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maininc_chi_edu_college_mno8_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles maininc_chi_edu_college_mno8.Leave
         Me.Validate()
         Me.Eme_chi_edu_tbl3_8BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
 
     End Sub
 
-    Private Sub maininc_chi_edu_study_mno8_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maininc_chi_edu_study_mno8_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles maininc_chi_edu_study_mno8.Leave
         Me.Validate()
         Me.Eme_chi_edu_tbl3_8BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
 
     End Sub
 
-    Private Sub maininc_chi_edu_area_mno8_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maininc_chi_edu_area_mno8_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles maininc_chi_edu_area_mno8.Leave
         Me.Validate()
         Me.Eme_chi_edu_tbl3_8BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
 
     End Sub
 
-    Private Sub maininc_chi_edu_kind_school_val2_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maininc_chi_edu_kind_school_val2_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles maininc_chi_edu_kind_school_val2.Validated
 
     End Sub
 
-    Private Sub maininc_chi_edu_kind_school_val3_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maininc_chi_edu_kind_school_val3_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles maininc_chi_edu_kind_school_val3.Validated
 
     End Sub
 
-    Private Sub maininc_chi_edu_kind_school_val4_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maininc_chi_edu_kind_school_val4_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles maininc_chi_edu_kind_school_val4.Validated
 
     End Sub
 
-    Private Sub maininc_chi_edu_kind_school_val5_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maininc_chi_edu_kind_school_val5_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles maininc_chi_edu_kind_school_val5.Validated
 
     End Sub
 
-    Private Sub maininc_chi_edu_kind_school_val6_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maininc_chi_edu_kind_school_val6_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles maininc_chi_edu_kind_school_val6.Validated
 
     End Sub
 
-    Private Sub maininc_chi_edu_kind_school_val7_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maininc_chi_edu_kind_school_val7_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles maininc_chi_edu_kind_school_val7.Validated
 
     End Sub
 
-    Private Sub maininc_chi_edu_kind_school_val8_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maininc_chi_edu_kind_school_val8_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles maininc_chi_edu_kind_school_val8.Validated
 
     End Sub
 
-    Private Sub maininc_chi_edu_ele_school_val2_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maininc_chi_edu_ele_school_val2_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles maininc_chi_edu_ele_school_val2.Validated
 
 
         ' The entry is committed and written first, because the rows below are read back from the

@@ -6,7 +6,7 @@ Partial Public Class Form1
     Friend WithEvents Eme_chi_edu_tbl3_3TableAdapter As MONEY_BALANCE_PLANNING.moneyDataSetTableAdapters.eme_chi_edu_tbl3_3TableAdapter
     Friend WithEvents maininc_chi_edu_all_upval_label3 As System.Windows.Forms.Label
 
-    Private Sub maininc_chi_edu_ele_school_val3_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maininc_chi_edu_ele_school_val3_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles maininc_chi_edu_ele_school_val3.Validated
         Dim money_diff, money_next, post_month As Double
         Dim i As Integer
         Dim age_stru As Double

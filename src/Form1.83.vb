@@ -14,7 +14,7 @@ Partial Public Class Form1
     ''' six elementary years, applies the yearly education increase, saves the per-year values and
     ''' totals, then recalculates the plan.
     ''' </summary>
-    Private Sub maininc_chi_edu_ele_school_val4_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maininc_chi_edu_ele_school_val4_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles maininc_chi_edu_ele_school_val4.Validated
         ' Commits the pending edit and saves the dataset first, because the lookups below query
         ' the database rather than the in-memory dataset.
         Me.Eme_chi_edu_tbl3_4BindingSource.EndEdit()

@@ -8,7 +8,7 @@ Partial Public Class Form1
     Friend WithEvents Eme_chi_edu_tbl3_5TableAdapter As MONEY_BALANCE_PLANNING.moneyDataSetTableAdapters.eme_chi_edu_tbl3_5TableAdapter
     Friend WithEvents maininc_chi_edu_all_upval_label5 As System.Windows.Forms.Label
 
-    Private Sub maininc_chi_edu_ele_school_val5_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maininc_chi_edu_ele_school_val5_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles maininc_chi_edu_ele_school_val5.Validated
         Dim edu_up_per As Decimal
         Dim sch_status_mno As String
         Dim school_age As Decimal

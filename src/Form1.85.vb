@@ -6,7 +6,7 @@ Partial Public Class Form1
     Friend WithEvents Eme_chi_edu_tbl3_6TableAdapter As MONEY_BALANCE_PLANNING.moneyDataSetTableAdapters.eme_chi_edu_tbl3_6TableAdapter
     Friend WithEvents maininc_chi_edu_all_upval_label6 As System.Windows.Forms.Label
 
-    Private Sub maininc_chi_edu_ele_school_val6_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maininc_chi_edu_ele_school_val6_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles maininc_chi_edu_ele_school_val6.Validated
         ' Pushes the pending textbox value into the dataset so UpdateAll saves it.
         Eme_chi_edu_tbl3_6BindingSource.EndEdit()
 

@@ -13,7 +13,7 @@ Partial Public Class Form1
     ''' year's plain and inflation-raised amount, then recalculates the stored and shown totals. Row
     ''' 0 of every lookup is read directly, so an empty result throws before anything is computed.
     ''' </summary>
-    Private Sub maininc_chi_edu_ele_school_val7_Validated(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub maininc_chi_edu_ele_school_val7_Validated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles maininc_chi_edu_ele_school_val7.Validated
 
         ' EndEdit must come before UpdateAll so the typed value is in the DataSet when it is
         ' saved; the reads below then see the saved row.

@@ -18,7 +18,7 @@ Partial Public Class Form1
     Friend WithEvents Eme_chi_edu_tbl3_8TableAdapter As MONEY_BALANCE_PLANNING.moneyDataSetTableAdapters.eme_chi_edu_tbl3_8TableAdapter
     Friend WithEvents maininc_chi_edu_all_upval_label8 As System.Windows.Forms.Label
 
-    Private Sub maininc_chi_edu_ele_school_val8_Validated(sender As Object, e As System.EventArgs)
+    Private Sub maininc_chi_edu_ele_school_val8_Validated(sender As Object, e As System.EventArgs) Handles maininc_chi_edu_ele_school_val8.Validated
         ' The edit is committed and saved before anything is re-read. The totals below sum
         ' ele_school_val from the database, so without this save they would still hold the old
         ' amount.
@@ -272,7 +272,7 @@ Partial Public Class Form1
     ''' This mirrors the elementary handler for the three middle school years. It differs in the
     ''' statuses that count as past or not yet enrolled, and in the base exponent of 13.
     ''' </summary>
-    Private Sub maininc_chi_edu_mid_school_val2_Validated(sender As Object, e As System.EventArgs)
+    Private Sub maininc_chi_edu_mid_school_val2_Validated(sender As Object, e As System.EventArgs) Handles maininc_chi_edu_mid_school_val2.Validated
         ' As in the elementary handler, the edit must be saved before the tables are re-read, or
         ' the totals would miss the new mid_school_val.
         Eme_chi_edu_tbl3_2BindingSource.EndEdit()

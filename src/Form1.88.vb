@@ -10,7 +10,7 @@ Partial Public Class Form1
     ''' directly in arithmetic. Each lookup below must return at least one row, since row 0 is read
     ''' without a check.
     ''' </summary>
-    Private Sub maininc_chi_edu_mid_school_val3_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maininc_chi_edu_mid_school_val3_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles maininc_chi_edu_mid_school_val3.Validated
         Me.Eme_chi_edu_tbl3_3BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
         Dim ste = Eme_chi_edu_tbl3_3TableAdapter.GetData(plan_sel_family_no.Text, sel_fami_pat_no.Text)
@@ -176,7 +176,7 @@ Partial Public Class Form1
     ''' This follows the same steps as the val3 handler, using the val4 textbox, the tbl3_4 rows,
     ''' arguments 4 and 3, and the label4 controls. Keep the two handlers in step.
     ''' </summary>
-    Private Sub maininc_chi_edu_mid_school_val4_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maininc_chi_edu_mid_school_val4_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles maininc_chi_edu_mid_school_val4.Validated
         Me.Eme_chi_edu_tbl3_4BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
 

@@ -9,7 +9,7 @@ Partial Public Class Form1
     ''' into yearly amounts, applies education inflation, stores the yearly amounts and the child's
     ''' totals, shows the totals and refreshes the overall education figures.
     ''' </summary>
-    Private Sub maininc_chi_edu_mid_school_val5_Validated(sender As Object, e As System.EventArgs)
+    Private Sub maininc_chi_edu_mid_school_val5_Validated(sender As Object, e As System.EventArgs) Handles maininc_chi_edu_mid_school_val5.Validated
         ' The bound edit is committed and the whole data set saved first, because the queries
         ' below read the database rather than the in-memory rows and would otherwise see the
         ' previous values.
@@ -209,7 +209,7 @@ Partial Public Class Form1
     ''' Performs the same steps as the tab-5 handler, using the 3_6 adapter, binding source and the
     ''' controls ending in 6; any change to one handler must be made in the other.
     ''' </summary>
-    Private Sub maininc_chi_edu_mid_school_val6_Validated(sender As Object, e As System.EventArgs)
+    Private Sub maininc_chi_edu_mid_school_val6_Validated(sender As Object, e As System.EventArgs) Handles maininc_chi_edu_mid_school_val6.Validated
         Me.Eme_chi_edu_tbl3_6BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
         Dim eme_chi_edu_tbl3_6_item As moneyDataSet.eme_chi_edu_tbl3_6DataTable = Me.Eme_chi_edu_tbl3_6TableAdapter.GetData(plan_sel_family_no.Text, sel_fami_pat_no.Text)

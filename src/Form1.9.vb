@@ -1,5 +1,5 @@
 Partial Public Class Form1
-    Private Sub chi_edu_mid_school_val3_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub chi_edu_mid_school_val3_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles chi_edu_mid_school_val3.Validated
         Dim child_edu_tbl_up As moneyDataSet.child_edu_tbl3DataTable
         Dim stru_detail As moneyDataSet.fam_stru_tblDataTable
         Dim pat_tbl_base As moneyDataSet.fam_pat_tblDataTable
@@ -188,7 +188,7 @@ Partial Public Class Form1
     ''' This handler takes the same steps as for the third child, using the fourth child's table,
     ''' text box and labels, with 4 as the child number.
     ''' </summary>
-    Private Sub chi_edu_mid_school_val4_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub chi_edu_mid_school_val4_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles chi_edu_mid_school_val4.Validated
         Dim child_edu_tbl_up As moneyDataSet.child_edu_tbl4DataTable
         Dim stru_detail As moneyDataSet.fam_stru_tblDataTable
         Dim pat_tbl_base As moneyDataSet.fam_pat_tblDataTable

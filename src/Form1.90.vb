@@ -11,7 +11,7 @@ Partial Public Class Form1
     ''' amounts and projects each one with the education inflation rate. It then saves them, shows
     ''' the child's totals and starts the overall recalculation.
     ''' </summary>
-    Private Sub maininc_chi_edu_mid_school_val7_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maininc_chi_edu_mid_school_val7_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles maininc_chi_edu_mid_school_val7.Validated
 
         ' Commits the edited value to the data set and the database before any rows are read.
         Eme_chi_edu_tbl3_7BindingSource.EndEdit()
@@ -226,7 +226,7 @@ Partial Public Class Form1
     ''' Same steps as the val7 handler, but reading eme_chi_edu_tbl3_8 and the totals queried with
     ''' 8. Changes to one handler belong in both.
     ''' </summary>
-    Private Sub maininc_chi_edu_mid_school_val8_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maininc_chi_edu_mid_school_val8_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles maininc_chi_edu_mid_school_val8.Validated
 
         Eme_chi_edu_tbl3_8BindingSource.EndEdit()
         TableAdapterManager.UpdateAll(Me.MoneyDataSet)

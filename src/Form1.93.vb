@@ -10,7 +10,7 @@ Partial Public Class Form1
     ''' the high-school years, inflates each year, saves those values, then recomputes this child's
     ''' education totals and the whole plan.
     ''' </summary>
-    Private Sub maininc_chi_edu_high_school_val6_Validated(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub maininc_chi_edu_high_school_val6_Validated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles maininc_chi_edu_high_school_val6.Validated
 
         'DataGridViewへの入力終了。変更が確定する。
         Me.Eme_chi_edu_tbl3_6BindingSource.EndEdit()
@@ -223,7 +223,7 @@ Partial Public Class Form1
     ''' Same steps as the handler for the first child box, but for the second child table and its
     ''' labels. Math.Pow here gives the same result as ^ there.
     ''' </summary>
-    Private Sub maininc_chi_edu_high_school_val7_Validated(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub maininc_chi_edu_high_school_val7_Validated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles maininc_chi_edu_high_school_val7.Validated
         'DataGridViewへの入力終了。変更が確定する。
         Me.Eme_chi_edu_tbl3_7BindingSource.EndEdit()
 

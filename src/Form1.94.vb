@@ -10,7 +10,7 @@ Partial Public Class Form1
 
     Friend WithEvents maininc_chi_edu_high_school_val8 As System.Windows.Forms.TextBox
 
-    Private Sub maininc_chi_edu_high_school_val8_Validated(sender As System.Object, e As System.EventArgs)
+    Private Sub maininc_chi_edu_high_school_val8_Validated(sender As System.Object, e As System.EventArgs) Handles maininc_chi_edu_high_school_val8.Validated
         ' Commit the bound text box edit into the DataSet first, or UpdateAll would save the old
         ' cost and the reads below would see it.
         Eme_chi_edu_tbl3_8BindingSource.EndEdit()

@@ -7,7 +7,7 @@ Partial Public Class Form1
     ''' Splits the entered university total into yearly amounts, saves them, then refreshes the
     ''' totals and the education budget.
     ''' </summary>
-    Private Sub maininc_chi_edu_college_school_val2_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maininc_chi_edu_college_school_val2_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles maininc_chi_edu_college_school_val2.Validated
 
         ' Commit the pending edit and save first, so the rows read back below include the value
         ' just entered.

@@ -8,7 +8,7 @@ Partial Public Class Form1
     ''' into yearly amounts, applies the education rate, stores yearly and total figures, and then
     ''' starts the overall recalculation.
     ''' </summary>
-    Private Sub maininc_chi_edu_college_school_val4_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maininc_chi_edu_college_school_val4_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles maininc_chi_edu_college_school_val4.Validated
         '大学（新規)
         Me.Eme_chi_edu_tbl3_4BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)

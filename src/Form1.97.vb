@@ -7,7 +7,7 @@ Partial Public Class Form1
 
     Friend WithEvents maininc_chi_edu_college_school_val5 As System.Windows.Forms.TextBox
 
-    Private Sub maininc_chi_edu_college_school_val5_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maininc_chi_edu_college_school_val5_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles maininc_chi_edu_college_school_val5.Validated
         'UPDATEの終了
         Eme_chi_edu_tbl3_5BindingSource.EndEdit()
 

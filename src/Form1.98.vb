@@ -13,7 +13,7 @@ Partial Public Class Form1
     ''' for the child's row and rebuilds the family's education totals. EndEdit and UpdateAll must
     ''' run first so the GetData calls below read the value just entered.
     ''' </summary>
-    Private Sub maininc_chi_edu_college_school_val6_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maininc_chi_edu_college_school_val6_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles maininc_chi_edu_college_school_val6.Validated
         Eme_chi_edu_tbl3_6BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
         Dim eme_chi_edu_tbl3_6DataTable As moneyDataSet.eme_chi_edu_tbl3_6DataTable

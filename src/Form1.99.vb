@@ -18,7 +18,7 @@ Partial Public Class Form1
     ''' EndEdit and UpdateAll run first so the database reads below see the row values just
     ''' committed.
     ''' </summary>
-    Private Sub maininc_chi_edu_college_school_val7_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub maininc_chi_edu_college_school_val7_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles maininc_chi_edu_college_school_val7.Validated
         '追加　20111202
         Me.Eme_chi_edu_tbl3_7BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)

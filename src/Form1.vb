@@ -14,7 +14,7 @@ Partial Public Class Form1
     ''' Recalculates the high-school cost split and this child's totals after the amount box loses
     ''' focus; nothing is recalculated or saved when no edu_mst row matches.
     ''' </summary>
-    Private Sub chi_edu_high_school_val1_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub chi_edu_high_school_val1_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles chi_edu_high_school_val1.Validated
 
         ' Commits the pending edit and saves it first, so the queries below read the stored values
         ' rather than the old ones.

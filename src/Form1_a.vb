@@ -15,7 +15,7 @@ Partial Public Class Form1
     ''' the yearly increase. It stores the yearly amounts, then refreshes and stores the overall
     ''' totals.
     ''' </summary>
-    Private Sub subinc_chi_edu_ele_school_val6_Validated(sender As System.Object, e As System.EventArgs)
+    Private Sub subinc_chi_edu_ele_school_val6_Validated(sender As System.Object, e As System.EventArgs) Handles subinc_chi_edu_ele_school_val6.Validated
 
         ' EndEdit pushes the typed value into MoneyDataSet; without it UpdateAll would save the
         ' old value.
