@@ -353,7 +353,7 @@ Partial Public Class Form1
     ''' This saves the edit, refreshes the stored aid year, and rebuilds the support total
     ''' counted from the base year.
     ''' </summary>
-    Private Sub maininc_child_mar_datalist_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub maininc_child_mar_datalist_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles maininc_child_mar_datalist.CellEndEdit
         Me.Emechimartbl2BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
         '2019/02/06参照先を変更

@@ -349,7 +349,7 @@ Lineend:
             e.Cancel = True
         End If
     End Sub
-    Private Sub subinc_child_mar_datalist_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub subinc_child_mar_datalist_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles subinc_child_mar_datalist.CellEndEdit
         ' The save and refill run before the totals so that the grid and the table reads reflect
         ' this edit.
         Me.Emechimartbl3BindingSource.EndEdit()

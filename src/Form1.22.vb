@@ -67,7 +67,7 @@ Partial Public Class Form1
             Exit Sub
         End If
     End Sub
-    Private Sub eme_life_ins_datalist_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub eme_life_ins_datalist_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles eme_life_ins_datalist.CellEndEdit
 
         ' The pending edit is pushed into the dataset first, or UpdateAll would save the row
         ' without the value just typed. The Fill afterwards reloads the saved rows.
@@ -259,7 +259,7 @@ dgv.Columns(e.ColumnIndex).Name = "emelifeins_spoincapselmno_colum" Then
         End If
     End Sub
 
-    Private Sub eme_damage_ins_datalist_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub eme_damage_ins_datalist_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles eme_damage_ins_datalist.CellEndEdit
         ' The pending edit is pushed into the dataset first, or UpdateAll would save the row
         ' without the value just typed.
         Me.EmedamageinstblBindingSource.EndEdit()

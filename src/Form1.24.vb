@@ -27,7 +27,7 @@ Partial Public Class Form1
     Friend WithEvents mainemehouse_emergency_pat_no_colum As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents house_all_val As System.Windows.Forms.DataGridViewTextBoxColumn
 
-    Private Sub maineme_house_datalist_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub maineme_house_datalist_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles maineme_house_datalist.CellEndEdit
         ' EndEdit must come before UpdateAll so the value just typed is in the DataSet when it is
         ' saved. Fill then reloads the table so the cells read below hold the stored values.
         EmehousetblBindingSource.EndEdit()

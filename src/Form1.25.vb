@@ -63,7 +63,7 @@ Partial Public Class Form1
 
 
 
-    Private Sub maineme_durable_goods_datalist_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub maineme_durable_goods_datalist_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles maineme_durable_goods_datalist.CellEndEdit
 
         ' Commit and save the edit first, because the recalculation below reads rows from the
         ' database, not from the grid; otherwise the value just typed would be left out.

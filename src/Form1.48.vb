@@ -345,7 +345,7 @@ Partial Class Form1
         End If
     End Sub
 
-    Private Sub maineme_child_mar_datalist_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub maineme_child_mar_datalist_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles maineme_child_mar_datalist.CellEndEdit
         ' The edit is saved and the table refilled before any recalculation, so the grid and the
         ' database agree.
         EmechimartblBindingSource.EndEdit()

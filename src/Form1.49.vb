@@ -62,7 +62,7 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub subeme_house_datalist_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub subeme_house_datalist_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles subeme_house_datalist.CellEndEdit
 
         ' EndEdit pushes the pending cell value into the data set first; without it, UpdateAll
         ' would not write the edit.

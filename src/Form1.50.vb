@@ -150,7 +150,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub subeme_durable_goods_datalist_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub subeme_durable_goods_datalist_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles subeme_durable_goods_datalist.CellEndEdit
         ' The edit is committed and saved first, because the recalculation below reads from the
         ' database, not from the grid.
         Me.Emeduragoodstbl1BindingSource.EndEdit()

@@ -61,7 +61,7 @@ Partial Public Class Form1
             e.Cancel = True
         End If
     End Sub
-    Private Sub subeme_leisure_datalist_CellEndEdit(sender As Object, e As DataGridViewCellEventArgs)
+    Private Sub subeme_leisure_datalist_CellEndEdit(sender As Object, e As DataGridViewCellEventArgs) Handles subeme_leisure_datalist.CellEndEdit
         ' The edit is committed and saved before the totals are rebuilt, because GetData below
         ' reads from the database. Without the save, the totals would use the values from before
         ' this edit.
@@ -171,7 +171,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub subeme_leisure_datalist_datalist_CellValidating(sender As Object, e As DataGridViewCellValidatingEventArgs)
+    Private Sub subeme_leisure_datalist_datalist_CellValidating(sender As Object, e As DataGridViewCellValidatingEventArgs) Handles subeme_leisure_datalist.CellValidating
         Dim dgvObj As DataGridView = CType(sender, DataGridView)
         If dgvObj.Columns(e.ColumnIndex).Name = "subemeleisure_name_colum" Then
             If TypeOf dgvObj.Columns(e.ColumnIndex) Is DataGridViewComboBoxColumn Then
@@ -208,7 +208,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub subeme_second_life_datalist_CellEndEdit(sender As Object, e As DataGridViewCellEventArgs)
+    Private Sub subeme_second_life_datalist_CellEndEdit(sender As Object, e As DataGridViewCellEventArgs) Handles subeme_second_life_datalist.CellEndEdit
         Me.Emesecondlifetbl1BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
         ' The grid is refilled right after saving. The totals below still read the database
@@ -330,7 +330,7 @@ Partial Public Class Form1
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
     End Sub
 
-    Private Sub subeme_arrd_found_Valideted(sender As Object, e As EventArgs)
+    Private Sub subeme_arrd_found_Valideted(sender As Object, e As EventArgs) Handles subeme_arrd_found.Validated
         Me.Validate()
         Arrdfoundtbl1BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)

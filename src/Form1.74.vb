@@ -379,7 +379,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub subeme_child_mar_datalist_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub subeme_child_mar_datalist_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles subeme_child_mar_datalist.CellEndEdit
         Dim h_age As Integer
         Dim bio_age_all As Double
         Dim i As Integer

@@ -57,7 +57,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub maininc_house_datalist_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub maininc_house_datalist_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles maininc_house_datalist.CellEndEdit
 
         Dim miud As DataGridView
         Dim new_mark_tbl As moneyDataSet.increase_budget_pay_tblDataTable

@@ -168,7 +168,7 @@ Partial Public Class Form1
     End Sub
 
     '耐久消費財CellEndEdit
-    Private Sub maininc_durable_goods_datalist_CellEndEdit(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub maininc_durable_goods_datalist_CellEndEdit(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles maininc_durable_goods_datalist.CellEndEdit
 
         ' The edit is committed and written to the database first, because the calculation below
         ' re-reads the rows with GetData. Without this it would use the value from before the

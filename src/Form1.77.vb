@@ -49,7 +49,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub maininc_leisure_datalist_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub maininc_leisure_datalist_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles maininc_leisure_datalist.CellEndEdit
         ' The edited cell is saved before the totals are recomputed, because the calculation below
         ' reads rows back through GetData rather than from the grid.
         Me.Emeleisuretbl2BindingSource.EndEdit()
@@ -168,7 +168,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub maininc_leisure_datalist_datalist_CellValidating(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellValidatingEventArgs)
+    Private Sub maininc_leisure_datalist_datalist_CellValidating(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellValidatingEventArgs) Handles maininc_leisure_datalist.CellValidating
         Dim dgv As DataGridView = DirectCast(sender, DataGridView)
         If dgv.Columns(e.ColumnIndex).Name = "mainincleisure_name_colum" AndAlso TypeOf dgv.Columns(e.ColumnIndex) Is DataGridViewComboBoxColumn Then
             Dim col As DataGridViewComboBoxColumn = _
@@ -200,7 +200,7 @@ Partial Public Class Form1
         End Select
     End Sub
 
-    Private Sub maininc_second_life_datalist_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub maininc_second_life_datalist_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles maininc_second_life_datalist.CellEndEdit
         Me.Emesecondlifetbl2BindingSource.EndEdit()
         ' The edit is saved and the table refilled before the sum is taken, because the
         ' calculation reads from the database.
