@@ -392,7 +392,6 @@ Partial Public Class Form1
         Dim nextMoney As Double
         Dim divmoney As Double
         Dim searchSchool As String
-        ' The fee table key is "大学" plus "collenge_mno". study_mno is appended only for "私立", and
         If f_chkCoNoDt.Item(0).collenge_mno = "国立" Then
             searchSchool = "大学" & f_chkCoNoDt.Item(0).collenge_mno
         ElseIf f_chkCoNoDt.Item(0).collenge_mno = "私立" And f_chkCoNoDt.Item(0).study_mno <> "" Then
@@ -407,7 +406,6 @@ Partial Public Class Form1
         Dim uni1_upval, uni2_upval, uni3_upval, uni4_upval, uni5_upval, uni6_upval As Double
 
         If MstSDt.Rows.Count > 0 Then
-            ' For "社会人" both yearly amounts are zero, so every year stored below is zero.
             If f_chkCoNoDt.Item(0).collenge_mno = "社会人" Then
                 thisMoney = 0.0
                 nextMoney = thisMoney
@@ -421,7 +419,6 @@ Partial Public Class Form1
                     Else
 
                         If f_chkCoNoDt.Item(0).area_mno = "仕送り" Then
-                            ' 1,000,000 × 3 = 4,200,000. An entry of 4,200,000 gives 1,200,000,
                             divmoney = MstSDt.Item(0).first_year_money + MstSDt.Item(0).send_money + (MstSDt.Item(0).next_year_money + MstSDt.Item(0).send_money) * (MstSDt.Item(0).school_age - 1)
                             thisMoney = Math.Ceiling(CDbl(Me.chi_edu_college_school_val8.Text) * (MstSDt.Item(0).first_year_money + MstSDt.Item(0).send_money) / divmoney)
                             nextMoney = Math.Ceiling(CDbl(Me.chi_edu_college_school_val8.Text) * (MstSDt.Item(0).next_year_money + MstSDt.Item(0).send_money) / divmoney)
@@ -433,7 +430,6 @@ Partial Public Class Form1
 
                     End If
                 Else
-                    ' A status other than "大学" uses the same weighted split as a first-year
                     If f_chkCoNoDt.Item(0).area_mno = "仕送り" Then
                         divmoney = MstSDt.Item(0).first_year_money + MstSDt.Item(0).send_money + (MstSDt.Item(0).next_year_money + MstSDt.Item(0).send_money) * (MstSDt.Item(0).school_age - 1)
                         thisMoney = Math.Ceiling(CDbl(Me.chi_edu_college_school_val8.Text) * (MstSDt.Item(0).first_year_money + MstSDt.Item(0).send_money) / divmoney)
@@ -445,7 +441,6 @@ Partial Public Class Form1
                     End If
                 End If
             End If
-            ' after the first adds one. With a 2% rate and exponent 2, 500,001 becomes 500,001 ×
             Dim strSchool As Double
             Dim colNoUni As Double
             colNoUni = 0
@@ -595,7 +590,6 @@ Partial Public Class Form1
             f_chkCoNoDt.Item(0).sch_status_mno = "中学校" Or _
             f_chkCoNoDt.Item(0).sch_status_mno = "高校" Then
                 Dim diffCnt As Double
-                ' a base date in June 14 years later, it gives 14, so entry is 19 − 14 = 5 years
                 If Not ageDt.Item(0).Isfam_birthdayNull Then
                     Dim splstr As String()
                     splstr = Split(ageDt.Item(0).fam_birthday, "/")
@@ -695,7 +689,6 @@ Partial Public Class Form1
         Dim subeme_chi_edu_tbl1_1DataTable As moneyDataSet.eme_chi_edu_tbl2_1DataTable
         ''@ 抽出２
         subeme_chi_edu_tbl1_1DataTable = Eme_chi_edu_tbl2_1TableAdapter.GetData(plan_sel_family_no.Text, sel_fami_pat_no.Text)
-        'fam_pat_tblの取得
         Dim fam_pat_tblDataTable As moneyDataSet.fam_pat_tblDataTable
         fam_pat_tblDataTable = Fam_pat_tblTableAdapter.GetDataBy1(plan_sel_family_no.Text, sel_fami_pat_no.Text)
 
@@ -740,7 +733,6 @@ Partial Public Class Form1
                 '@ 小学校・小学校２分割でない
                 If subeme_chi_edu_tbl1_1DataTable(0).sch_status_grade <> 1 Then
                     '@ ele_cv1(仮変数）＝Int(@学校教育２．入力教育費／@年額計算月数）
-                    '@ele_cv2(仮変数）
                     ele_cv1 = Math.Ceiling(subeme_chi_edu_ele_school_val1.Text / (edu_mstDataTable(0).school_age - subeme_chi_edu_tbl1_1DataTable(0).sch_status_grade + 1))
                     ele_cv2 = ele_cv1
                 Else
@@ -947,7 +939,6 @@ Partial Public Class Form1
         Me.Eme_chi_edu_tbl1_5BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
         Dim tbl2db As moneyDataSet.eme_chi_edu_tbl1_5DataTable
-        'テーブルeme_chi_edu_tbl1_5を開く
         tbl2db = Eme_chi_edu_tbl1_5TableAdapter.GetData(CInt(Me.plan_sel_family_no.Text), CInt(Me.sel_fami_pat_no.Text))
         Dim fam_pat_tbl As moneyDataSet.fam_pat_tblDataTable
         fam_pat_tbl = Fam_pat_tblTableAdapter.GetDataBy1(CInt(Me.plan_sel_family_no.Text), CInt(Me.sel_fami_pat_no.Text))
@@ -1076,7 +1067,6 @@ Partial Public Class Form1
         Me.Eme_chi_edu_tbl1_6BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
         Dim tbl2db As moneyDataSet.eme_chi_edu_tbl1_6DataTable
-        'テーブルeme_chi_edu_tbl1_6を開く
         tbl2db = Eme_chi_edu_tbl1_6TableAdapter.GetData(CInt(Me.plan_sel_family_no.Text), CInt(Me.sel_fami_pat_no.Text))
         Dim fam_pat_tbl As moneyDataSet.fam_pat_tblDataTable
         fam_pat_tbl = Fam_pat_tblTableAdapter.GetDataBy1(CInt(Me.plan_sel_family_no.Text), CInt(Me.sel_fami_pat_no.Text))
@@ -1205,7 +1195,6 @@ Partial Public Class Form1
         Me.Eme_chi_edu_tbl1_7BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
         Dim tbl2db As moneyDataSet.eme_chi_edu_tbl1_7DataTable
-        'テーブルeme_chi_edu_tbl1_7を開く
         tbl2db = Eme_chi_edu_tbl1_7TableAdapter.GetData(CInt(Me.plan_sel_family_no.Text), CInt(Me.sel_fami_pat_no.Text))
         Dim fam_pat_tbl As moneyDataSet.fam_pat_tblDataTable
         fam_pat_tbl = Fam_pat_tblTableAdapter.GetDataBy1(CInt(Me.plan_sel_family_no.Text), CInt(Me.sel_fami_pat_no.Text))
@@ -1334,7 +1323,6 @@ Partial Public Class Form1
         Me.Eme_chi_edu_tbl1_8BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
         Dim tbl2db As moneyDataSet.eme_chi_edu_tbl1_8DataTable
-        'テーブルeme_chi_edu_tbl1_8を開く
         tbl2db = Eme_chi_edu_tbl1_8TableAdapter.GetData(CInt(Me.plan_sel_family_no.Text), CInt(Me.sel_fami_pat_no.Text))
         Dim fam_pat_tbl As moneyDataSet.fam_pat_tblDataTable
         fam_pat_tbl = Fam_pat_tblTableAdapter.GetDataBy1(CInt(Me.plan_sel_family_no.Text), CInt(Me.sel_fami_pat_no.Text))
@@ -1470,7 +1458,6 @@ Partial Public Class Form1
         fam_pat_data1 = Fam_pat_tblTableAdapter.GetDataBy1(plan_sel_family_no.Text, sel_fami_pat_no.Text)
         Dim base_date As String()
         base_date = Split(fam_pat_data1.Item(0).base_date, "/")
-        'budget_pay_tblデータ
         Dim bud1 As MONEY_BALANCE_PLANNING.moneyDataSet.increase_budget_pay_tblDataTable
         bud1 = Increase_budget_pay_tblTableAdapter.GetData(plan_sel_family_no.Text, sel_fami_pat_no.Text)
         Dim edu_up_per As Decimal
@@ -1483,7 +1470,6 @@ Partial Public Class Form1
         '大学設定
         Dim all As Double
         Dim cs_gname As String
-        ' The lookup key for edu_mst is 大学 followed by collenge_mno, plus study_mno only for 私立
         If fam_pat_data.Item(0).collenge_mno = "国立" Then
             cs_gname = "大学" & fam_pat_data.Item(0).collenge_mno
         ElseIf fam_pat_data.Item(0).collenge_mno = "私立" And fam_pat_data.Item(0).study_mno <> "" Then
@@ -1494,7 +1480,6 @@ Partial Public Class Form1
         Dim edu_mst As MONEY_BALANCE_PLANNING.moneyDataSet.edu_mstDataTable
         edu_mst = Edu_mstTableAdapter.GetData(cs_gname)
         If edu_mst.Rows.Count > 0 Then '本体
-            ' 社会人 gives zero for every year, but the year blocks below still run and save those
             If fam_pat_data.Item(0).collenge_mno = "社会人" Then
                 uni_school_first_year_val = 0
                 uni_school_next_year_val = uni_school_first_year_val
