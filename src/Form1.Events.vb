@@ -3,7 +3,7 @@ Partial Public Class Form1
 
 #Region "企業手当て"
     Private Sub Death_retire_20TextBox1_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Death_retire_20TextBox1.Validating
-        obj.NumCkTx(sender, e)
+        obj.NumCkTxn(sender, e)
     End Sub
 
     Private Sub Death_retire_20TextBox1_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Death_retire_20TextBox1.Validated
@@ -13,7 +13,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Death_retire_30TextBox1_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Death_retire_30TextBox1.Validating
-        obj.NumCkTx(sender, e)
+        obj.NumCkTxn(sender, e)
     End Sub
 
     Private Sub Death_retire_30TextBox1_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Death_retire_30TextBox1.Validated
@@ -23,7 +23,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Death_retire_40TextBox1_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Death_retire_40TextBox1.Validating
-        obj.NumCkTx(sender, e)
+        obj.NumCkTxn(sender, e)
     End Sub
 
     Private Sub Death_retire_40TextBox1_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Death_retire_40TextBox1.Validated
@@ -33,7 +33,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Death_retire_50TextBox1_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Death_retire_50TextBox1.Validating
-        obj.NumCkTx(sender, e)
+        obj.NumCkTxn(sender, e)
     End Sub
 
     Private Sub Death_retire_50TextBox1_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Death_retire_50TextBox1.Validated
@@ -43,7 +43,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Bedrid_yea_valTextBox1_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Bedrid_yea_valTextBox1.Validating
-        obj.NumCkTx(sender, e)
+        obj.NumCkTxn(sender, e)
     End Sub
 
     Private Sub Bedrid_yea_valTextBox1_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Bedrid_yea_valTextBox1.Validated
@@ -63,7 +63,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Death_retire_20TextBox2_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Death_retire_20TextBox2.Validating
-        obj.NumCkTx(sender, e)
+        obj.NumCkTxn(sender, e)
     End Sub
 
     Private Sub Death_retire_20TextBox2_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Death_retire_20TextBox2.Validated
@@ -73,7 +73,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Death_retire_30TextBox2_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Death_retire_30TextBox2.Validating
-        obj.NumCkTx(sender, e)
+        obj.NumCkTxn(sender, e)
     End Sub
 
     Private Sub Death_retire_30TextBox2_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Death_retire_30TextBox2.Validated
@@ -83,7 +83,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Death_retire_40TextBox2_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Death_retire_40TextBox2.Validating
-        obj.NumCkTx(sender, e)
+        obj.NumCkTxn(sender, e)
     End Sub
 
     Private Sub Death_retire_40TextBox2_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Death_retire_40TextBox2.Validated
@@ -93,7 +93,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Death_retire_50TextBox2_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Death_retire_50TextBox2.Validating
-        obj.NumCkTx(sender, e)
+        obj.NumCkTxn(sender, e)
     End Sub
 
     Private Sub Death_retire_50TextBox2_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Death_retire_50TextBox2.Validated
@@ -103,7 +103,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Bedrid_yea_valTextBox2_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Bedrid_yea_valTextBox2.Validating
-        obj.NumCkTx(sender, e)
+        obj.NumCkTxn(sender, e)
     End Sub
 
     Private Sub Bedrid_yea_valTextBox2_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Bedrid_yea_valTextBox2.Validated
@@ -126,7 +126,7 @@ Partial Public Class Form1
 
 #Region "生活費"
     Private Sub Food_budgetTextBox_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Food_budgetTextBox.Validating
-        obj.NumCkTx(sender, e)
+        obj.NumCkTxn(sender, e)
     End Sub
 
     Private Sub Food_budgetTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Food_budgetTextBox.Validated
@@ -136,7 +136,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Utilities_costTextBox_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Utilities_costTextBox.Validating
-        obj.NumCkTx(sender, e)
+        obj.NumCkTxn(sender, e)
     End Sub
 
     Private Sub Utilities_costTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Utilities_costTextBox.Validated
@@ -146,7 +146,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Line_news_costTextBox_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Line_news_costTextBox.Validating
-        obj.NumCkTx(sender, e)
+        obj.NumCkTxn(sender, e)
     End Sub
 
     Private Sub Line_news_costTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Line_news_costTextBox.Validated
@@ -156,7 +156,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Conv_goods_costTextBox_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Conv_goods_costTextBox.Validating
-        obj.NumCkTx(sender, e)
+        obj.NumCkTxn(sender, e)
     End Sub
 
     Private Sub Conv_goods_costTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Conv_goods_costTextBox.Validated
@@ -166,7 +166,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Medical_costTextBox_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Medical_costTextBox.Validating
-        obj.NumCkTx(sender, e)
+        obj.NumCkTxn(sender, e)
     End Sub
 
     Private Sub Medical_costTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Medical_costTextBox.Validated
