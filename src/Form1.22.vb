@@ -81,7 +81,7 @@ Partial Public Class Form1
         Dim dgv As DataGridView = DirectCast(sender, DataGridView)
         Dim age As Integer
 
-        If dgv.Columns(e.ColumnIndex).Name = "emelifeins_contyear_colum" Or dgv.Columns(e.ColumnIndex).Name = "emelife_ins_insure_colum" Then
+        If dgv.Columns(e.ColumnIndex).Name = "emelifeins_contyear_colum" Or dgv.Columns(e.ColumnIndex).Name = "emelifeins_insurefsno_colum" Then
             ' The age is only worked out when both the column 3 and the column 6 cells hold
             ' values.
             If IsDBNull(dgv.Item(3, e.RowIndex).Value) = False And IsDBNull(dgv.Item(6, e.RowIndex).Value) = False Then
@@ -101,11 +101,11 @@ Partial Public Class Form1
         ' Editing any of these columns recomputes both totals from every saved row, not just the
         ' edited one.
         If dgv.Columns(e.ColumnIndex).Name = "emelifeins_annualpremium_colum" Or _
-dgv.Columns(e.ColumnIndex).Name = "emelifeins_pay_period_colum" Or _
-dgv.Columns(e.ColumnIndex).Name = "emelifeins_cont_year_colum" Or _
-dgv.Columns(e.ColumnIndex).Name = "emelifeinss_selshouldselmno_colum" Or _
+dgv.Columns(e.ColumnIndex).Name = "emelifeins_paymentperiod_colum" Or _
+dgv.Columns(e.ColumnIndex).Name = "emelifeins_contyear_colum" Or _
+dgv.Columns(e.ColumnIndex).Name = "emelifeins_selshouldselmno_colum" Or _
 dgv.Columns(e.ColumnIndex).Name = "emelifeins_sposhouldselmno_colum" Or _
-dgv.Columns(e.ColumnIndex).Name = "emelifeins_selincapselmno_colum" Or _
+dgv.Columns(e.ColumnIndex).Name = "emelifeins_seleincapselmno_colum" Or _
 dgv.Columns(e.ColumnIndex).Name = "emelifeins_spoincapselmno_colum" Then
 
             dt = Fam_pat_tblTableAdapter.GetDataBy1(CInt(plan_sel_family_no.Text), CInt(sel_fami_pat_no.Text))
@@ -271,7 +271,7 @@ dgv.Columns(e.ColumnIndex).Name = "emelifeins_spoincapselmno_colum" Then
         Dim dgv As DataGridView = DirectCast(sender, DataGridView)
         Dim age As Integer
 
-        If dgv.Columns(e.ColumnIndex).Name = "emedamageins_contyear_colum" Or dgv.Columns(e.ColumnIndex).Name = "emedamage_ins_insure_colum" Then
+        If dgv.Columns(e.ColumnIndex).Name = "emedamageins_contyear_colum" Or dgv.Columns(e.ColumnIndex).Name = "emedamageins_insurefsno_colum" Then
             ' This grid takes the second value from column 5, not column 6 as the life insurance
             ' grid does.
             If IsDBNull(dgv.Item(3, e.RowIndex).Value) = False And IsDBNull(dgv.Item(5, e.RowIndex).Value) = False Then

@@ -183,7 +183,7 @@ Partial Public Class Form1
          Or miud.Columns(e.ColumnIndex).Name = "maininchouse_houserepmno_colum" Or miud.Columns(e.ColumnIndex).Name = "maininchouse_scheyear_colum" _
          Or miud.Columns(e.ColumnIndex).Name = "maininchouse_commonexpenses_colum" Or miud.Columns(e.ColumnIndex).Name = "maininchouse_parkingfees_colum" _
          Or miud.Columns(e.ColumnIndex).Name = "maininchouse_aidval_colum" Or miud.Columns(e.ColumnIndex).Name = "maininchouse_propertytax_colum" _
-         Or miud.Columns(e.ColumnIndex).Name = "maininchouse_insurance_colum" Or miud.Columns(e.ColumnIndex).Name = "maininchouse_changemno_colum" _
+         Or miud.Columns(e.ColumnIndex).Name = "maininchouse_insurance_colum" Or miud.Columns(e.ColumnIndex).Name = "maininchouse_rentchangemno_colum" _
          Or miud.Columns(e.ColumnIndex).Name = "maininchouse_rent_colum" Or miud.Columns(e.ColumnIndex).Name = "maininchouse_housingcosts_colum" _
          Or miud.Columns(e.ColumnIndex).Name = "maininchouse_mortgageremrate_colum" Then
 

@@ -1945,7 +1945,7 @@ Partial Public Class Form1
          Or miud.Columns(e.ColumnIndex).Name = "subinchouse_houserepmno_colum" Or miud.Columns(e.ColumnIndex).Name = "subinchouse_scheyear_colum" _
          Or miud.Columns(e.ColumnIndex).Name = "subinchouse_commonexpenses_colum" Or miud.Columns(e.ColumnIndex).Name = "subinchouse_parkingfees_colum" _
          Or miud.Columns(e.ColumnIndex).Name = "subinchouse_aidval_colum" Or miud.Columns(e.ColumnIndex).Name = "subinchouse_propertytax_colum" _
-         Or miud.Columns(e.ColumnIndex).Name = "subinchouse_insurace_colum" Or miud.Columns(e.ColumnIndex).Name = "subinchouse_changemno_colum" _
+         Or miud.Columns(e.ColumnIndex).Name = "subinchouse_insurace_colum" Or miud.Columns(e.ColumnIndex).Name = "subinchouse_rentchangemno_colum" _
          Or miud.Columns(e.ColumnIndex).Name = "subinchouse_rent_colum" Or miud.Columns(e.ColumnIndex).Name = "subinchouse_housingcosts_colum" _
          Or miud.Columns(e.ColumnIndex).Name = "subinchouse_mortgageremrate_colum" Then
 
