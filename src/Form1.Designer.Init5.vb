@@ -8601,6 +8601,8 @@ Partial Class Form1
         '
         'User_hist_tblBindingSource
         '
+        Me.User_hist_tblBindingSource.DataMember = "user_hist_tbl"
+        Me.User_hist_tblBindingSource.DataSource = Me.MoneyDataSet
         '
         'User_hist_tblTableAdapter
         '

@@ -106,11 +106,14 @@ Partial Class Form1
         Me.TableAdapterManager.eme_second_life_tbl1TableAdapter = Me.Eme_second_life_tbl1TableAdapter
         Me.TableAdapterManager.eme_second_life_tbl2TableAdapter = Me.Eme_second_life_tbl2TableAdapter
         Me.TableAdapterManager.eme_second_life_tbl3TableAdapter = Me.Eme_second_life_tbl3TableAdapter
+        Me.TableAdapterManager.eme_soc_ins_tblTableAdapter = Me.Eme_soc_ins_tblTableAdapter
+        Me.TableAdapterManager.eme_tax_tblTableAdapter = Me.Eme_tax_tblTableAdapter
         Me.TableAdapterManager.eme_tmp_income_tblTableAdapter = Me.Eme_tmp_income_tblTableAdapter
         Me.TableAdapterManager.emergency_pat_tblTableAdapter = Me.Emergency_pat_tblTableAdapter
         Me.TableAdapterManager.emergency_pat_tbl1TableAdapter = Me.Emergency_pat_tbl1TableAdapter
         Me.TableAdapterManager.emergency_pat_tbl2TableAdapter = Me.Emergency_pat_tbl2TableAdapter
         Me.TableAdapterManager.emergency_pat_tbl3TableAdapter = Me.Emergency_pat_tbl3TableAdapter
+        Me.TableAdapterManager.fam_pat_tblTableAdapter = Me.Fam_pat_tblTableAdapter
         Me.TableAdapterManager.fam_stru_tblTableAdapter = Me.Fam_stru_tblTableAdapter
         Me.TableAdapterManager.fin_asset_tblTableAdapter = Me.Fin_asset_tblTableAdapter
         Me.TableAdapterManager.house_tblTableAdapter = Me.House_tblTableAdapter
@@ -122,8 +125,10 @@ Partial Class Form1
         Me.TableAdapterManager.re_interd_tblTableAdapter = Me.Re_interd_tblTableAdapter
         Me.TableAdapterManager.real_estate_tblTableAdapter = Me.Real_estate_tblTableAdapter
         Me.TableAdapterManager.second_life_tblTableAdapter = Me.Second_life_tblTableAdapter
+        Me.TableAdapterManager.soc_ins_tblTableAdapter = Me.Soc_ins_tblTableAdapter
         Me.TableAdapterManager.surpen_fai_tblTableAdapter = Me.Surpen_fai_tblTableAdapter
         Me.TableAdapterManager.surpen_fai_tbl1TableAdapter = Me.Surpen_fai_tbl1TableAdapter
+        Me.TableAdapterManager.tax_tblTableAdapter = Me.Tax_tblTableAdapter
         Me.TableAdapterManager.tmp_imcome_tblTableAdapter = Me.Tmp_imcome_tblTableAdapter
         Me.TableAdapterManager.UpdateOrder = MONEY_BALANCE_PLANNING.moneyDataSetTableAdapters.TableAdapterManager.UpdateOrderOption.InsertUpdateDelete
         '
