@@ -7,116 +7,6 @@ Partial Class Form1
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponentPart2()
         '
-        'last_up_date_text
-        '
-        Me.last_up_date_text.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Fampattblf1BindingSource, "update_date", True))
-        Me.last_up_date_text.Location = New System.Drawing.Point(94, 52)
-        Me.last_up_date_text.Name = "last_up_date_text"
-        Me.last_up_date_text.ReadOnly = True
-        Me.last_up_date_text.Size = New System.Drawing.Size(80, 19)
-        Me.last_up_date_text.TabIndex = 0
-        '
-        'base_date_text
-        '
-        Me.base_date_text.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Fampattblf1BindingSource, "base_date", True))
-        Me.base_date_text.Location = New System.Drawing.Point(8, 52)
-        Me.base_date_text.Name = "base_date_text"
-        Me.base_date_text.ReadOnly = True
-        Me.base_date_text.Size = New System.Drawing.Size(80, 19)
-        Me.base_date_text.TabIndex = 1
-        '
-        'closing_month
-        '
-        Me.closing_month.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Fampattblf1BindingSource, "closing_month", True))
-        Me.closing_month.Location = New System.Drawing.Point(180, 52)
-        Me.closing_month.Name = "closing_month"
-        Me.closing_month.Size = New System.Drawing.Size(40, 19)
-        Me.closing_month.TabIndex = 2
-        '
-        'lifeplan_income_text
-        '
-        Me.lifeplan_income_text.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Fampattblf1BindingSource, "all_income", True))
-        Me.lifeplan_income_text.Location = New System.Drawing.Point(226, 52)
-        Me.lifeplan_income_text.Name = "lifeplan_income_text"
-        Me.lifeplan_income_text.ReadOnly = True
-        Me.lifeplan_income_text.Size = New System.Drawing.Size(90, 19)
-        Me.lifeplan_income_text.TabIndex = 3
-        '
-        'lifeplan_pay_text
-        '
-        Me.lifeplan_pay_text.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Fampattblf1BindingSource, "all_pay", True))
-        Me.lifeplan_pay_text.Location = New System.Drawing.Point(322, 52)
-        Me.lifeplan_pay_text.Name = "lifeplan_pay_text"
-        Me.lifeplan_pay_text.ReadOnly = True
-        Me.lifeplan_pay_text.Size = New System.Drawing.Size(90, 19)
-        Me.lifeplan_pay_text.TabIndex = 4
-        '
-        'back_menu_btn
-        '
-        Me.back_menu_btn.Location = New System.Drawing.Point(893, 28)
-        Me.back_menu_btn.Name = "back_menu_btn"
-        Me.back_menu_btn.Size = New System.Drawing.Size(116, 40)
-        Me.back_menu_btn.TabIndex = 5
-        Me.back_menu_btn.Text = "リストに戻る"
-        Me.back_menu_btn.UseVisualStyleBackColor = True
-        '
-        'name_fam7
-        '
-        Me.name_fam7.AutoSize = True
-        Me.name_fam7.Location = New System.Drawing.Point(776, 32)
-        Me.name_fam7.Name = "name_fam7"
-        Me.name_fam7.Size = New System.Drawing.Size(95, 12)
-        Me.name_fam7.TabIndex = 6
-        '
-        'pic_fam7
-        '
-        Me.pic_fam7.Location = New System.Drawing.Point(758, 30)
-        Me.pic_fam7.Name = "pic_fam7"
-        Me.pic_fam7.Size = New System.Drawing.Size(16, 16)
-        Me.pic_fam7.TabIndex = 7
-        Me.pic_fam7.TabStop = False
-        '
-        'name_fam6
-        '
-        Me.name_fam6.AutoSize = True
-        Me.name_fam6.Location = New System.Drawing.Point(651, 32)
-        Me.name_fam6.Name = "name_fam6"
-        Me.name_fam6.Size = New System.Drawing.Size(95, 12)
-        Me.name_fam6.TabIndex = 8
-        '
-        'pic_fam6
-        '
-        Me.pic_fam6.Location = New System.Drawing.Point(633, 30)
-        Me.pic_fam6.Name = "pic_fam6"
-        Me.pic_fam6.Size = New System.Drawing.Size(16, 16)
-        Me.pic_fam6.TabIndex = 9
-        Me.pic_fam6.TabStop = False
-        '
-        'name_fam5
-        '
-        Me.name_fam5.AutoSize = True
-        Me.name_fam5.Location = New System.Drawing.Point(526, 32)
-        Me.name_fam5.Name = "name_fam5"
-        Me.name_fam5.Size = New System.Drawing.Size(95, 12)
-        Me.name_fam5.TabIndex = 10
-        '
-        'pic_fam5
-        '
-        Me.pic_fam5.Location = New System.Drawing.Point(508, 30)
-        Me.pic_fam5.Name = "pic_fam5"
-        Me.pic_fam5.Size = New System.Drawing.Size(16, 16)
-        Me.pic_fam5.TabIndex = 11
-        Me.pic_fam5.TabStop = False
-        '
-        'Cover_btn
-        '
-        Me.Cover_btn.Location = New System.Drawing.Point(110, 632)
-        Me.Cover_btn.Name = "Cover_btn"
-        Me.Cover_btn.Size = New System.Drawing.Size(100, 45)
-        Me.Cover_btn.TabIndex = 12
-        Me.Cover_btn.Text = "表紙"
-        Me.Cover_btn.UseVisualStyleBackColor = True
-        '
         'main_program_panel
         '
         Me.main_program_panel.Controls.Add(Me.main_program_tabcontrol)
@@ -124,7 +14,7 @@ Partial Class Form1
         Me.main_program_panel.Location = New System.Drawing.Point(4, 98)
         Me.main_program_panel.Name = "main_program_panel"
         Me.main_program_panel.Size = New System.Drawing.Size(1008, 500)
-        Me.main_program_panel.TabIndex = 13
+        Me.main_program_panel.TabIndex = 0
         '
         'main_program_tabcontrol
         '
@@ -9001,6 +8891,417 @@ Partial Class Form1
         Me.maineme_chi_edu_school_type_label7.Size = New System.Drawing.Size(60, 12)
         Me.maineme_chi_edu_school_type_label7.TabIndex = 9
         Me.maineme_chi_edu_school_type_label7.Text = "学校種別"
+        '
+        'maineme_chi_edu_college_label7
+        '
+        Me.maineme_chi_edu_college_label7.AutoSize = True
+        Me.maineme_chi_edu_college_label7.Location = New System.Drawing.Point(510, 3)
+        Me.maineme_chi_edu_college_label7.Name = "maineme_chi_edu_college_label7"
+        Me.maineme_chi_edu_college_label7.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_college_label7.TabIndex = 10
+        Me.maineme_chi_edu_college_label7.Text = "大学"
+        '
+        'maineme_chi_edu_high_school_label7
+        '
+        Me.maineme_chi_edu_high_school_label7.AutoSize = True
+        Me.maineme_chi_edu_high_school_label7.Location = New System.Drawing.Point(400, 3)
+        Me.maineme_chi_edu_high_school_label7.Name = "maineme_chi_edu_high_school_label7"
+        Me.maineme_chi_edu_high_school_label7.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_high_school_label7.TabIndex = 11
+        Me.maineme_chi_edu_high_school_label7.Text = "高校"
+        '
+        'maineme_chi_edu_mid_school_label7
+        '
+        Me.maineme_chi_edu_mid_school_label7.AutoSize = True
+        Me.maineme_chi_edu_mid_school_label7.Location = New System.Drawing.Point(290, 3)
+        Me.maineme_chi_edu_mid_school_label7.Name = "maineme_chi_edu_mid_school_label7"
+        Me.maineme_chi_edu_mid_school_label7.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_mid_school_label7.TabIndex = 12
+        Me.maineme_chi_edu_mid_school_label7.Text = "中学校"
+        '
+        'maineme_chi_edu_ele_school_label7
+        '
+        Me.maineme_chi_edu_ele_school_label7.AutoSize = True
+        Me.maineme_chi_edu_ele_school_label7.Location = New System.Drawing.Point(180, 3)
+        Me.maineme_chi_edu_ele_school_label7.Name = "maineme_chi_edu_ele_school_label7"
+        Me.maineme_chi_edu_ele_school_label7.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_ele_school_label7.TabIndex = 13
+        Me.maineme_chi_edu_ele_school_label7.Text = "小学校"
+        '
+        'maineme_chi_edu_kind_school_label7
+        '
+        Me.maineme_chi_edu_kind_school_label7.AutoSize = True
+        Me.maineme_chi_edu_kind_school_label7.Location = New System.Drawing.Point(70, 3)
+        Me.maineme_chi_edu_kind_school_label7.Name = "maineme_chi_edu_kind_school_label7"
+        Me.maineme_chi_edu_kind_school_label7.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_kind_school_label7.TabIndex = 14
+        Me.maineme_chi_edu_kind_school_label7.Text = "幼稚園"
+        '
+        'maineme_chi_edu_all_val_panel7
+        '
+        Me.maineme_chi_edu_all_val_panel7.Controls.Add(Me.maineme_chi_edu_all_vals_label7)
+        Me.maineme_chi_edu_all_val_panel7.Controls.Add(Me.maineme_chi_edu_all_upval_label7)
+        Me.maineme_chi_edu_all_val_panel7.Location = New System.Drawing.Point(851, 74)
+        Me.maineme_chi_edu_all_val_panel7.Name = "maineme_chi_edu_all_val_panel7"
+        Me.maineme_chi_edu_all_val_panel7.Size = New System.Drawing.Size(97, 46)
+        Me.maineme_chi_edu_all_val_panel7.TabIndex = 11
+        '
+        'maineme_chi_edu_all_vals_label7
+        '
+        Me.maineme_chi_edu_all_vals_label7.AutoSize = True
+        Me.maineme_chi_edu_all_vals_label7.Location = New System.Drawing.Point(3, 3)
+        Me.maineme_chi_edu_all_vals_label7.Name = "maineme_chi_edu_all_vals_label7"
+        Me.maineme_chi_edu_all_vals_label7.Size = New System.Drawing.Size(60, 12)
+        Me.maineme_chi_edu_all_vals_label7.TabIndex = 0
+        Me.maineme_chi_edu_all_vals_label7.Text = "合計金額"
+        '
+        'maineme_chi_edu_all_upval_label7
+        '
+        Me.maineme_chi_edu_all_upval_label7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_7BindingSource, "upall_val", True))
+        Me.maineme_chi_edu_all_upval_label7.Location = New System.Drawing.Point(3, 30)
+        Me.maineme_chi_edu_all_upval_label7.Name = "maineme_chi_edu_all_upval_label7"
+        Me.maineme_chi_edu_all_upval_label7.Size = New System.Drawing.Size(80, 12)
+        Me.maineme_chi_edu_all_upval_label7.TabIndex = 1
+        '
+        'maineme_chi_edu6
+        '
+        Me.maineme_chi_edu6.Controls.Add(Me.maineme_chi_edu_grade_label6)
+        Me.maineme_chi_edu6.Controls.Add(Me.maineme_chi_edu_year_label6)
+        Me.maineme_chi_edu6.Controls.Add(Me.maineme_chi_edu_year_text6)
+        Me.maineme_chi_edu6.Controls.Add(Me.maineme_chi_edu_status_label6)
+        Me.maineme_chi_edu6.Controls.Add(Me.maineme_chi_edu_status_combo6)
+        Me.maineme_chi_edu6.Controls.Add(Me.maineme_chi_edu_fs_age_label6)
+        Me.maineme_chi_edu6.Controls.Add(Me.maineme_chi_edu_age_label6)
+        Me.maineme_chi_edu6.Controls.Add(Me.maineme_chi_edu_fsno_label6)
+        Me.maineme_chi_edu6.Controls.Add(Me.maineme_chi_edu_fsno_text6)
+        Me.maineme_chi_edu6.Controls.Add(Me.maineme_chi_edu_school_val_panel6)
+        Me.maineme_chi_edu6.Controls.Add(Me.maineme_chi_edu_school_type_panel6)
+        Me.maineme_chi_edu6.Controls.Add(Me.maineme_chi_edu_all_val_panel6)
+        Me.maineme_chi_edu6.Location = New System.Drawing.Point(6, 294)
+        Me.maineme_chi_edu6.Name = "maineme_chi_edu6"
+        Me.maineme_chi_edu6.Size = New System.Drawing.Size(957, 124)
+        Me.maineme_chi_edu6.TabIndex = 4
+        '
+        'maineme_chi_edu_grade_label6
+        '
+        Me.maineme_chi_edu_grade_label6.AutoSize = True
+        Me.maineme_chi_edu_grade_label6.Location = New System.Drawing.Point(413, 8)
+        Me.maineme_chi_edu_grade_label6.Name = "maineme_chi_edu_grade_label6"
+        Me.maineme_chi_edu_grade_label6.Size = New System.Drawing.Size(30, 12)
+        Me.maineme_chi_edu_grade_label6.TabIndex = 0
+        Me.maineme_chi_edu_grade_label6.Text = "年生"
+        '
+        'maineme_chi_edu_year_label6
+        '
+        Me.maineme_chi_edu_year_label6.AutoSize = True
+        Me.maineme_chi_edu_year_label6.Location = New System.Drawing.Point(351, 8)
+        Me.maineme_chi_edu_year_label6.Name = "maineme_chi_edu_year_label6"
+        Me.maineme_chi_edu_year_label6.Size = New System.Drawing.Size(30, 12)
+        Me.maineme_chi_edu_year_label6.TabIndex = 1
+        Me.maineme_chi_edu_year_label6.Text = "学年"
+        '
+        'maineme_chi_edu_year_text6
+        '
+        Me.maineme_chi_edu_year_text6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_6BindingSource, "sch_status_grade", True))
+        Me.maineme_chi_edu_year_text6.Location = New System.Drawing.Point(387, 8)
+        Me.maineme_chi_edu_year_text6.Name = "maineme_chi_edu_year_text6"
+        Me.maineme_chi_edu_year_text6.Size = New System.Drawing.Size(20, 12)
+        Me.maineme_chi_edu_year_text6.TabIndex = 2
+        '
+        'maineme_chi_edu_status_label6
+        '
+        Me.maineme_chi_edu_status_label6.AutoSize = True
+        Me.maineme_chi_edu_status_label6.Location = New System.Drawing.Point(229, 8)
+        Me.maineme_chi_edu_status_label6.Name = "maineme_chi_edu_status_label6"
+        Me.maineme_chi_edu_status_label6.Size = New System.Drawing.Size(50, 12)
+        Me.maineme_chi_edu_status_label6.TabIndex = 3
+        Me.maineme_chi_edu_status_label6.Text = "就学状況"
+        '
+        'maineme_chi_edu_status_combo6
+        '
+        Me.maineme_chi_edu_status_combo6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_6BindingSource, "sch_status_mno", True))
+        Me.maineme_chi_edu_status_combo6.Location = New System.Drawing.Point(285, 8)
+        Me.maineme_chi_edu_status_combo6.Name = "maineme_chi_edu_status_combo6"
+        Me.maineme_chi_edu_status_combo6.Size = New System.Drawing.Size(60, 12)
+        Me.maineme_chi_edu_status_combo6.TabIndex = 4
+        '
+        'maineme_chi_edu_fs_age_label6
+        '
+        Me.maineme_chi_edu_fs_age_label6.AutoSize = True
+        Me.maineme_chi_edu_fs_age_label6.Location = New System.Drawing.Point(183, 8)
+        Me.maineme_chi_edu_fs_age_label6.Name = "maineme_chi_edu_fs_age_label6"
+        Me.maineme_chi_edu_fs_age_label6.Size = New System.Drawing.Size(40, 12)
+        Me.maineme_chi_edu_fs_age_label6.TabIndex = 5
+        '
+        'maineme_chi_edu_age_label6
+        '
+        Me.maineme_chi_edu_age_label6.AutoSize = True
+        Me.maineme_chi_edu_age_label6.Location = New System.Drawing.Point(147, 8)
+        Me.maineme_chi_edu_age_label6.Name = "maineme_chi_edu_age_label6"
+        Me.maineme_chi_edu_age_label6.Size = New System.Drawing.Size(30, 12)
+        Me.maineme_chi_edu_age_label6.TabIndex = 6
+        Me.maineme_chi_edu_age_label6.Text = "年齢"
+        '
+        'maineme_chi_edu_fsno_label6
+        '
+        Me.maineme_chi_edu_fsno_label6.AutoSize = True
+        Me.maineme_chi_edu_fsno_label6.Location = New System.Drawing.Point(5, 8)
+        Me.maineme_chi_edu_fsno_label6.Name = "maineme_chi_edu_fsno_label6"
+        Me.maineme_chi_edu_fsno_label6.Size = New System.Drawing.Size(40, 12)
+        Me.maineme_chi_edu_fsno_label6.TabIndex = 7
+        Me.maineme_chi_edu_fsno_label6.Text = "お子様"
+        '
+        'maineme_chi_edu_fsno_text6
+        '
+        Me.maineme_chi_edu_fsno_text6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_6BindingSource, "child_edu_fs_no", True))
+        Me.maineme_chi_edu_fsno_text6.Location = New System.Drawing.Point(51, 8)
+        Me.maineme_chi_edu_fsno_text6.Name = "maineme_chi_edu_fsno_text6"
+        Me.maineme_chi_edu_fsno_text6.Size = New System.Drawing.Size(90, 12)
+        Me.maineme_chi_edu_fsno_text6.TabIndex = 8
+        '
+        'maineme_chi_edu_school_val_panel6
+        '
+        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_mid_school_val6)
+        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_kind_school_val6)
+        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_colleges_val_label6)
+        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_college_val_det_btn6)
+        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_college_val_label6)
+        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_high_val_det_btn6)
+        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_high_val_label6)
+        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_mid_val_det_btn6)
+        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_mid_val_label6)
+        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_ele_val_det_btn6)
+        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_ele_val_label6)
+        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_kind_val_det_btn6)
+        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_kind_val_label6)
+        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_school_val_label6)
+        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_all_val_label6)
+        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_ele_school_val6)
+        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_high_school_val6)
+        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_college_school_val6)
+        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_school_test_val_btn6)
+        Me.maineme_chi_edu_school_val_panel6.Location = New System.Drawing.Point(3, 74)
+        Me.maineme_chi_edu_school_val_panel6.Name = "maineme_chi_edu_school_val_panel6"
+        Me.maineme_chi_edu_school_val_panel6.Size = New System.Drawing.Size(845, 46)
+        Me.maineme_chi_edu_school_val_panel6.TabIndex = 9
+        '
+        'maineme_chi_edu_mid_school_val6
+        '
+        Me.maineme_chi_edu_mid_school_val6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_6BindingSource, "mid_school_val", True))
+        Me.maineme_chi_edu_mid_school_val6.Location = New System.Drawing.Point(290, 19)
+        Me.maineme_chi_edu_mid_school_val6.Name = "maineme_chi_edu_mid_school_val6"
+        Me.maineme_chi_edu_mid_school_val6.Size = New System.Drawing.Size(58, 19)
+        Me.maineme_chi_edu_mid_school_val6.TabIndex = 0
+        '
+        'maineme_chi_edu_kind_school_val6
+        '
+        Me.maineme_chi_edu_kind_school_val6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_6BindingSource, "kind_school_val", True))
+        Me.maineme_chi_edu_kind_school_val6.Location = New System.Drawing.Point(70, 19)
+        Me.maineme_chi_edu_kind_school_val6.Name = "maineme_chi_edu_kind_school_val6"
+        Me.maineme_chi_edu_kind_school_val6.Size = New System.Drawing.Size(58, 19)
+        Me.maineme_chi_edu_kind_school_val6.TabIndex = 1
+        '
+        'maineme_chi_edu_colleges_val_label6
+        '
+        Me.maineme_chi_edu_colleges_val_label6.AutoSize = True
+        Me.maineme_chi_edu_colleges_val_label6.Location = New System.Drawing.Point(620, 3)
+        Me.maineme_chi_edu_colleges_val_label6.Name = "maineme_chi_edu_colleges_val_label6"
+        Me.maineme_chi_edu_colleges_val_label6.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_colleges_val_label6.TabIndex = 2
+        Me.maineme_chi_edu_colleges_val_label6.Text = "大学等"
+        '
+        'maineme_chi_edu_college_val_det_btn6
+        '
+        Me.maineme_chi_edu_college_val_det_btn6.Location = New System.Drawing.Point(570, 18)
+        Me.maineme_chi_edu_college_val_det_btn6.Name = "maineme_chi_edu_college_val_det_btn6"
+        Me.maineme_chi_edu_college_val_det_btn6.Size = New System.Drawing.Size(40, 21)
+        Me.maineme_chi_edu_college_val_det_btn6.TabIndex = 3
+        Me.maineme_chi_edu_college_val_det_btn6.Text = "詳細"
+        Me.maineme_chi_edu_college_val_det_btn6.UseVisualStyleBackColor = True
+        '
+        'maineme_chi_edu_college_val_label6
+        '
+        Me.maineme_chi_edu_college_val_label6.AutoSize = True
+        Me.maineme_chi_edu_college_val_label6.Location = New System.Drawing.Point(510, 3)
+        Me.maineme_chi_edu_college_val_label6.Name = "maineme_chi_edu_college_val_label6"
+        Me.maineme_chi_edu_college_val_label6.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_college_val_label6.TabIndex = 4
+        Me.maineme_chi_edu_college_val_label6.Text = "大学"
+        '
+        'maineme_chi_edu_high_val_det_btn6
+        '
+        Me.maineme_chi_edu_high_val_det_btn6.Location = New System.Drawing.Point(460, 18)
+        Me.maineme_chi_edu_high_val_det_btn6.Name = "maineme_chi_edu_high_val_det_btn6"
+        Me.maineme_chi_edu_high_val_det_btn6.Size = New System.Drawing.Size(40, 21)
+        Me.maineme_chi_edu_high_val_det_btn6.TabIndex = 5
+        Me.maineme_chi_edu_high_val_det_btn6.Text = "詳細"
+        Me.maineme_chi_edu_high_val_det_btn6.UseVisualStyleBackColor = True
+        '
+        'maineme_chi_edu_high_val_label6
+        '
+        Me.maineme_chi_edu_high_val_label6.AutoSize = True
+        Me.maineme_chi_edu_high_val_label6.Location = New System.Drawing.Point(400, 3)
+        Me.maineme_chi_edu_high_val_label6.Name = "maineme_chi_edu_high_val_label6"
+        Me.maineme_chi_edu_high_val_label6.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_high_val_label6.TabIndex = 6
+        Me.maineme_chi_edu_high_val_label6.Text = "高校"
+        '
+        'maineme_chi_edu_mid_val_det_btn6
+        '
+        Me.maineme_chi_edu_mid_val_det_btn6.Location = New System.Drawing.Point(350, 18)
+        Me.maineme_chi_edu_mid_val_det_btn6.Name = "maineme_chi_edu_mid_val_det_btn6"
+        Me.maineme_chi_edu_mid_val_det_btn6.Size = New System.Drawing.Size(40, 21)
+        Me.maineme_chi_edu_mid_val_det_btn6.TabIndex = 7
+        Me.maineme_chi_edu_mid_val_det_btn6.Text = "詳細"
+        Me.maineme_chi_edu_mid_val_det_btn6.UseVisualStyleBackColor = True
+        '
+        'maineme_chi_edu_mid_val_label6
+        '
+        Me.maineme_chi_edu_mid_val_label6.AutoSize = True
+        Me.maineme_chi_edu_mid_val_label6.Location = New System.Drawing.Point(290, 3)
+        Me.maineme_chi_edu_mid_val_label6.Name = "maineme_chi_edu_mid_val_label6"
+        Me.maineme_chi_edu_mid_val_label6.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_mid_val_label6.TabIndex = 8
+        Me.maineme_chi_edu_mid_val_label6.Text = "中学校"
+        '
+        'maineme_chi_edu_ele_val_det_btn6
+        '
+        Me.maineme_chi_edu_ele_val_det_btn6.Location = New System.Drawing.Point(240, 18)
+        Me.maineme_chi_edu_ele_val_det_btn6.Name = "maineme_chi_edu_ele_val_det_btn6"
+        Me.maineme_chi_edu_ele_val_det_btn6.Size = New System.Drawing.Size(40, 21)
+        Me.maineme_chi_edu_ele_val_det_btn6.TabIndex = 9
+        Me.maineme_chi_edu_ele_val_det_btn6.Text = "詳細"
+        Me.maineme_chi_edu_ele_val_det_btn6.UseVisualStyleBackColor = True
+        '
+        'maineme_chi_edu_ele_val_label6
+        '
+        Me.maineme_chi_edu_ele_val_label6.AutoSize = True
+        Me.maineme_chi_edu_ele_val_label6.Location = New System.Drawing.Point(180, 3)
+        Me.maineme_chi_edu_ele_val_label6.Name = "maineme_chi_edu_ele_val_label6"
+        Me.maineme_chi_edu_ele_val_label6.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_ele_val_label6.TabIndex = 10
+        Me.maineme_chi_edu_ele_val_label6.Text = "小学校"
+        '
+        'maineme_chi_edu_kind_val_det_btn6
+        '
+        Me.maineme_chi_edu_kind_val_det_btn6.Location = New System.Drawing.Point(130, 18)
+        Me.maineme_chi_edu_kind_val_det_btn6.Name = "maineme_chi_edu_kind_val_det_btn6"
+        Me.maineme_chi_edu_kind_val_det_btn6.Size = New System.Drawing.Size(40, 21)
+        Me.maineme_chi_edu_kind_val_det_btn6.TabIndex = 11
+        Me.maineme_chi_edu_kind_val_det_btn6.Text = "詳細"
+        Me.maineme_chi_edu_kind_val_det_btn6.UseVisualStyleBackColor = True
+        '
+        'maineme_chi_edu_kind_val_label6
+        '
+        Me.maineme_chi_edu_kind_val_label6.AutoSize = True
+        Me.maineme_chi_edu_kind_val_label6.Location = New System.Drawing.Point(70, 3)
+        Me.maineme_chi_edu_kind_val_label6.Name = "maineme_chi_edu_kind_val_label6"
+        Me.maineme_chi_edu_kind_val_label6.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_kind_val_label6.TabIndex = 12
+        Me.maineme_chi_edu_kind_val_label6.Text = "幼稚園"
+        '
+        'maineme_chi_edu_school_val_label6
+        '
+        Me.maineme_chi_edu_school_val_label6.AutoSize = True
+        Me.maineme_chi_edu_school_val_label6.Location = New System.Drawing.Point(5, 24)
+        Me.maineme_chi_edu_school_val_label6.Name = "maineme_chi_edu_school_val_label6"
+        Me.maineme_chi_edu_school_val_label6.Size = New System.Drawing.Size(60, 12)
+        Me.maineme_chi_edu_school_val_label6.TabIndex = 13
+        Me.maineme_chi_edu_school_val_label6.Text = "教育費"
+        '
+        'maineme_chi_edu_all_val_label6
+        '
+        Me.maineme_chi_edu_all_val_label6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_6BindingSource, "all_val", True))
+        Me.maineme_chi_edu_all_val_label6.Location = New System.Drawing.Point(3, 17)
+        Me.maineme_chi_edu_all_val_label6.Name = "maineme_chi_edu_all_val_label6"
+        Me.maineme_chi_edu_all_val_label6.Size = New System.Drawing.Size(80, 12)
+        Me.maineme_chi_edu_all_val_label6.TabIndex = 14
+        '
+        'maineme_chi_edu_ele_school_val6
+        '
+        Me.maineme_chi_edu_ele_school_val6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_6BindingSource, "ele_school_val", True))
+        Me.maineme_chi_edu_ele_school_val6.Location = New System.Drawing.Point(180, 19)
+        Me.maineme_chi_edu_ele_school_val6.Name = "maineme_chi_edu_ele_school_val6"
+        Me.maineme_chi_edu_ele_school_val6.Size = New System.Drawing.Size(58, 19)
+        Me.maineme_chi_edu_ele_school_val6.TabIndex = 15
+        '
+        'maineme_chi_edu_high_school_val6
+        '
+        Me.maineme_chi_edu_high_school_val6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_6BindingSource, "high_school_val", True))
+        Me.maineme_chi_edu_high_school_val6.Location = New System.Drawing.Point(400, 19)
+        Me.maineme_chi_edu_high_school_val6.Name = "maineme_chi_edu_high_school_val6"
+        Me.maineme_chi_edu_high_school_val6.Size = New System.Drawing.Size(58, 19)
+        Me.maineme_chi_edu_high_school_val6.TabIndex = 16
+        '
+        'maineme_chi_edu_college_school_val6
+        '
+        Me.maineme_chi_edu_college_school_val6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_6BindingSource, "univ_school_val", True))
+        Me.maineme_chi_edu_college_school_val6.Location = New System.Drawing.Point(510, 19)
+        Me.maineme_chi_edu_college_school_val6.Name = "maineme_chi_edu_college_school_val6"
+        Me.maineme_chi_edu_college_school_val6.Size = New System.Drawing.Size(58, 19)
+        Me.maineme_chi_edu_college_school_val6.TabIndex = 17
+        '
+        'maineme_chi_edu_school_test_val_btn6
+        '
+        Me.maineme_chi_edu_school_test_val_btn6.Location = New System.Drawing.Point(620, 17)
+        Me.maineme_chi_edu_school_test_val_btn6.Name = "maineme_chi_edu_school_test_val_btn6"
+        Me.maineme_chi_edu_school_test_val_btn6.Size = New System.Drawing.Size(100, 23)
+        Me.maineme_chi_edu_school_test_val_btn6.TabIndex = 18
+        Me.maineme_chi_edu_school_test_val_btn6.Text = "教育費参考資料"
+        Me.maineme_chi_edu_school_test_val_btn6.UseVisualStyleBackColor = True
+        '
+        'maineme_chi_edu_school_type_panel6
+        '
+        Me.maineme_chi_edu_school_type_panel6.Controls.Add(Me.maineme_chi_edu_area_mno6)
+        Me.maineme_chi_edu_school_type_panel6.Controls.Add(Me.maineme_chi_edu_area_label6)
+        Me.maineme_chi_edu_school_type_panel6.Controls.Add(Me.maineme_chi_edu_study_mno6)
+        Me.maineme_chi_edu_school_type_panel6.Controls.Add(Me.maineme_chi_edu_colleges_label6)
+        Me.maineme_chi_edu_school_type_panel6.Controls.Add(Me.maineme_chi_edu_college_mno6)
+        Me.maineme_chi_edu_school_type_panel6.Controls.Add(Me.maineme_chi_edu_high_school_mno6)
+        Me.maineme_chi_edu_school_type_panel6.Controls.Add(Me.maineme_chi_edu_mid_school_mno6)
+        Me.maineme_chi_edu_school_type_panel6.Controls.Add(Me.maineme_chi_edu_ele_school_mno6)
+        Me.maineme_chi_edu_school_type_panel6.Controls.Add(Me.maineme_chi_edu_kind_school_mno6)
+        Me.maineme_chi_edu_school_type_panel6.Controls.Add(Me.maineme_chi_edu_school_type_label6)
+        Me.maineme_chi_edu_school_type_panel6.Controls.Add(Me.maineme_chi_edu_college_label6)
+        Me.maineme_chi_edu_school_type_panel6.Controls.Add(Me.maineme_chi_edu_high_school_label6)
+        Me.maineme_chi_edu_school_type_panel6.Controls.Add(Me.maineme_chi_edu_mid_school_label6)
+        Me.maineme_chi_edu_school_type_panel6.Controls.Add(Me.maineme_chi_edu_ele_school_label6)
+        Me.maineme_chi_edu_school_type_panel6.Controls.Add(Me.maineme_chi_edu_kind_school_label6)
+        Me.maineme_chi_edu_school_type_panel6.Location = New System.Drawing.Point(3, 26)
+        Me.maineme_chi_edu_school_type_panel6.Name = "maineme_chi_edu_school_type_panel6"
+        Me.maineme_chi_edu_school_type_panel6.Size = New System.Drawing.Size(947, 46)
+        Me.maineme_chi_edu_school_type_panel6.TabIndex = 10
+        '
+        'maineme_chi_edu_area_mno6
+        '
+        Me.maineme_chi_edu_area_mno6.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_6BindingSource, "area_mno", True))
+        Me.maineme_chi_edu_area_mno6.DataSource = Me.Areamst51BindingSource
+        Me.maineme_chi_edu_area_mno6.DisplayMember = "area_name"
+        Me.maineme_chi_edu_area_mno6.FormattingEnabled = True
+        Me.maineme_chi_edu_area_mno6.Location = New System.Drawing.Point(730, 19)
+        Me.maineme_chi_edu_area_mno6.Name = "maineme_chi_edu_area_mno6"
+        Me.maineme_chi_edu_area_mno6.Size = New System.Drawing.Size(100, 20)
+        Me.maineme_chi_edu_area_mno6.TabIndex = 0
+        '
+        'maineme_chi_edu_area_label6
+        '
+        Me.maineme_chi_edu_area_label6.AutoSize = True
+        Me.maineme_chi_edu_area_label6.Location = New System.Drawing.Point(730, 3)
+        Me.maineme_chi_edu_area_label6.Name = "maineme_chi_edu_area_label6"
+        Me.maineme_chi_edu_area_label6.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_area_label6.TabIndex = 1
+        Me.maineme_chi_edu_area_label6.Text = "住まい"
+        '
+        'maineme_chi_edu_study_mno6
+        '
+        Me.maineme_chi_edu_study_mno6.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_6BindingSource, "study_mno", True))
+        Me.maineme_chi_edu_study_mno6.DataSource = Me.Studymst51BindingSource
+        Me.maineme_chi_edu_study_mno6.DisplayMember = "study_name"
+        Me.maineme_chi_edu_study_mno6.FormattingEnabled = True
+        Me.maineme_chi_edu_study_mno6.Location = New System.Drawing.Point(620, 19)
+        Me.maineme_chi_edu_study_mno6.Name = "maineme_chi_edu_study_mno6"
+        Me.maineme_chi_edu_study_mno6.Size = New System.Drawing.Size(100, 20)
+        Me.maineme_chi_edu_study_mno6.TabIndex = 2
     End Sub
 
 End Class

@@ -7,417 +7,6 @@ Partial Class Form1
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponentPart3()
         '
-        'maineme_chi_edu_college_label7
-        '
-        Me.maineme_chi_edu_college_label7.AutoSize = True
-        Me.maineme_chi_edu_college_label7.Location = New System.Drawing.Point(510, 3)
-        Me.maineme_chi_edu_college_label7.Name = "maineme_chi_edu_college_label7"
-        Me.maineme_chi_edu_college_label7.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_college_label7.TabIndex = 10
-        Me.maineme_chi_edu_college_label7.Text = "大学"
-        '
-        'maineme_chi_edu_high_school_label7
-        '
-        Me.maineme_chi_edu_high_school_label7.AutoSize = True
-        Me.maineme_chi_edu_high_school_label7.Location = New System.Drawing.Point(400, 3)
-        Me.maineme_chi_edu_high_school_label7.Name = "maineme_chi_edu_high_school_label7"
-        Me.maineme_chi_edu_high_school_label7.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_high_school_label7.TabIndex = 11
-        Me.maineme_chi_edu_high_school_label7.Text = "高校"
-        '
-        'maineme_chi_edu_mid_school_label7
-        '
-        Me.maineme_chi_edu_mid_school_label7.AutoSize = True
-        Me.maineme_chi_edu_mid_school_label7.Location = New System.Drawing.Point(290, 3)
-        Me.maineme_chi_edu_mid_school_label7.Name = "maineme_chi_edu_mid_school_label7"
-        Me.maineme_chi_edu_mid_school_label7.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_mid_school_label7.TabIndex = 12
-        Me.maineme_chi_edu_mid_school_label7.Text = "中学校"
-        '
-        'maineme_chi_edu_ele_school_label7
-        '
-        Me.maineme_chi_edu_ele_school_label7.AutoSize = True
-        Me.maineme_chi_edu_ele_school_label7.Location = New System.Drawing.Point(180, 3)
-        Me.maineme_chi_edu_ele_school_label7.Name = "maineme_chi_edu_ele_school_label7"
-        Me.maineme_chi_edu_ele_school_label7.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_ele_school_label7.TabIndex = 13
-        Me.maineme_chi_edu_ele_school_label7.Text = "小学校"
-        '
-        'maineme_chi_edu_kind_school_label7
-        '
-        Me.maineme_chi_edu_kind_school_label7.AutoSize = True
-        Me.maineme_chi_edu_kind_school_label7.Location = New System.Drawing.Point(70, 3)
-        Me.maineme_chi_edu_kind_school_label7.Name = "maineme_chi_edu_kind_school_label7"
-        Me.maineme_chi_edu_kind_school_label7.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_kind_school_label7.TabIndex = 14
-        Me.maineme_chi_edu_kind_school_label7.Text = "幼稚園"
-        '
-        'maineme_chi_edu_all_val_panel7
-        '
-        Me.maineme_chi_edu_all_val_panel7.Controls.Add(Me.maineme_chi_edu_all_vals_label7)
-        Me.maineme_chi_edu_all_val_panel7.Controls.Add(Me.maineme_chi_edu_all_upval_label7)
-        Me.maineme_chi_edu_all_val_panel7.Location = New System.Drawing.Point(851, 74)
-        Me.maineme_chi_edu_all_val_panel7.Name = "maineme_chi_edu_all_val_panel7"
-        Me.maineme_chi_edu_all_val_panel7.Size = New System.Drawing.Size(97, 46)
-        Me.maineme_chi_edu_all_val_panel7.TabIndex = 11
-        '
-        'maineme_chi_edu_all_vals_label7
-        '
-        Me.maineme_chi_edu_all_vals_label7.AutoSize = True
-        Me.maineme_chi_edu_all_vals_label7.Location = New System.Drawing.Point(3, 3)
-        Me.maineme_chi_edu_all_vals_label7.Name = "maineme_chi_edu_all_vals_label7"
-        Me.maineme_chi_edu_all_vals_label7.Size = New System.Drawing.Size(60, 12)
-        Me.maineme_chi_edu_all_vals_label7.TabIndex = 0
-        Me.maineme_chi_edu_all_vals_label7.Text = "合計金額"
-        '
-        'maineme_chi_edu_all_upval_label7
-        '
-        Me.maineme_chi_edu_all_upval_label7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_7BindingSource, "upall_val", True))
-        Me.maineme_chi_edu_all_upval_label7.Location = New System.Drawing.Point(3, 30)
-        Me.maineme_chi_edu_all_upval_label7.Name = "maineme_chi_edu_all_upval_label7"
-        Me.maineme_chi_edu_all_upval_label7.Size = New System.Drawing.Size(80, 12)
-        Me.maineme_chi_edu_all_upval_label7.TabIndex = 1
-        '
-        'maineme_chi_edu6
-        '
-        Me.maineme_chi_edu6.Controls.Add(Me.maineme_chi_edu_grade_label6)
-        Me.maineme_chi_edu6.Controls.Add(Me.maineme_chi_edu_year_label6)
-        Me.maineme_chi_edu6.Controls.Add(Me.maineme_chi_edu_year_text6)
-        Me.maineme_chi_edu6.Controls.Add(Me.maineme_chi_edu_status_label6)
-        Me.maineme_chi_edu6.Controls.Add(Me.maineme_chi_edu_status_combo6)
-        Me.maineme_chi_edu6.Controls.Add(Me.maineme_chi_edu_fs_age_label6)
-        Me.maineme_chi_edu6.Controls.Add(Me.maineme_chi_edu_age_label6)
-        Me.maineme_chi_edu6.Controls.Add(Me.maineme_chi_edu_fsno_label6)
-        Me.maineme_chi_edu6.Controls.Add(Me.maineme_chi_edu_fsno_text6)
-        Me.maineme_chi_edu6.Controls.Add(Me.maineme_chi_edu_school_val_panel6)
-        Me.maineme_chi_edu6.Controls.Add(Me.maineme_chi_edu_school_type_panel6)
-        Me.maineme_chi_edu6.Controls.Add(Me.maineme_chi_edu_all_val_panel6)
-        Me.maineme_chi_edu6.Location = New System.Drawing.Point(6, 294)
-        Me.maineme_chi_edu6.Name = "maineme_chi_edu6"
-        Me.maineme_chi_edu6.Size = New System.Drawing.Size(957, 124)
-        Me.maineme_chi_edu6.TabIndex = 4
-        '
-        'maineme_chi_edu_grade_label6
-        '
-        Me.maineme_chi_edu_grade_label6.AutoSize = True
-        Me.maineme_chi_edu_grade_label6.Location = New System.Drawing.Point(413, 8)
-        Me.maineme_chi_edu_grade_label6.Name = "maineme_chi_edu_grade_label6"
-        Me.maineme_chi_edu_grade_label6.Size = New System.Drawing.Size(30, 12)
-        Me.maineme_chi_edu_grade_label6.TabIndex = 0
-        Me.maineme_chi_edu_grade_label6.Text = "年生"
-        '
-        'maineme_chi_edu_year_label6
-        '
-        Me.maineme_chi_edu_year_label6.AutoSize = True
-        Me.maineme_chi_edu_year_label6.Location = New System.Drawing.Point(351, 8)
-        Me.maineme_chi_edu_year_label6.Name = "maineme_chi_edu_year_label6"
-        Me.maineme_chi_edu_year_label6.Size = New System.Drawing.Size(30, 12)
-        Me.maineme_chi_edu_year_label6.TabIndex = 1
-        Me.maineme_chi_edu_year_label6.Text = "学年"
-        '
-        'maineme_chi_edu_year_text6
-        '
-        Me.maineme_chi_edu_year_text6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_6BindingSource, "sch_status_grade", True))
-        Me.maineme_chi_edu_year_text6.Location = New System.Drawing.Point(387, 8)
-        Me.maineme_chi_edu_year_text6.Name = "maineme_chi_edu_year_text6"
-        Me.maineme_chi_edu_year_text6.Size = New System.Drawing.Size(20, 12)
-        Me.maineme_chi_edu_year_text6.TabIndex = 2
-        '
-        'maineme_chi_edu_status_label6
-        '
-        Me.maineme_chi_edu_status_label6.AutoSize = True
-        Me.maineme_chi_edu_status_label6.Location = New System.Drawing.Point(229, 8)
-        Me.maineme_chi_edu_status_label6.Name = "maineme_chi_edu_status_label6"
-        Me.maineme_chi_edu_status_label6.Size = New System.Drawing.Size(50, 12)
-        Me.maineme_chi_edu_status_label6.TabIndex = 3
-        Me.maineme_chi_edu_status_label6.Text = "就学状況"
-        '
-        'maineme_chi_edu_status_combo6
-        '
-        Me.maineme_chi_edu_status_combo6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_6BindingSource, "sch_status_mno", True))
-        Me.maineme_chi_edu_status_combo6.Location = New System.Drawing.Point(285, 8)
-        Me.maineme_chi_edu_status_combo6.Name = "maineme_chi_edu_status_combo6"
-        Me.maineme_chi_edu_status_combo6.Size = New System.Drawing.Size(60, 12)
-        Me.maineme_chi_edu_status_combo6.TabIndex = 4
-        '
-        'maineme_chi_edu_fs_age_label6
-        '
-        Me.maineme_chi_edu_fs_age_label6.AutoSize = True
-        Me.maineme_chi_edu_fs_age_label6.Location = New System.Drawing.Point(183, 8)
-        Me.maineme_chi_edu_fs_age_label6.Name = "maineme_chi_edu_fs_age_label6"
-        Me.maineme_chi_edu_fs_age_label6.Size = New System.Drawing.Size(40, 12)
-        Me.maineme_chi_edu_fs_age_label6.TabIndex = 5
-        '
-        'maineme_chi_edu_age_label6
-        '
-        Me.maineme_chi_edu_age_label6.AutoSize = True
-        Me.maineme_chi_edu_age_label6.Location = New System.Drawing.Point(147, 8)
-        Me.maineme_chi_edu_age_label6.Name = "maineme_chi_edu_age_label6"
-        Me.maineme_chi_edu_age_label6.Size = New System.Drawing.Size(30, 12)
-        Me.maineme_chi_edu_age_label6.TabIndex = 6
-        Me.maineme_chi_edu_age_label6.Text = "年齢"
-        '
-        'maineme_chi_edu_fsno_label6
-        '
-        Me.maineme_chi_edu_fsno_label6.AutoSize = True
-        Me.maineme_chi_edu_fsno_label6.Location = New System.Drawing.Point(5, 8)
-        Me.maineme_chi_edu_fsno_label6.Name = "maineme_chi_edu_fsno_label6"
-        Me.maineme_chi_edu_fsno_label6.Size = New System.Drawing.Size(40, 12)
-        Me.maineme_chi_edu_fsno_label6.TabIndex = 7
-        Me.maineme_chi_edu_fsno_label6.Text = "お子様"
-        '
-        'maineme_chi_edu_fsno_text6
-        '
-        Me.maineme_chi_edu_fsno_text6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_6BindingSource, "child_edu_fs_no", True))
-        Me.maineme_chi_edu_fsno_text6.Location = New System.Drawing.Point(51, 8)
-        Me.maineme_chi_edu_fsno_text6.Name = "maineme_chi_edu_fsno_text6"
-        Me.maineme_chi_edu_fsno_text6.Size = New System.Drawing.Size(90, 12)
-        Me.maineme_chi_edu_fsno_text6.TabIndex = 8
-        '
-        'maineme_chi_edu_school_val_panel6
-        '
-        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_mid_school_val6)
-        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_kind_school_val6)
-        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_colleges_val_label6)
-        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_college_val_det_btn6)
-        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_college_val_label6)
-        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_high_val_det_btn6)
-        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_high_val_label6)
-        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_mid_val_det_btn6)
-        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_mid_val_label6)
-        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_ele_val_det_btn6)
-        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_ele_val_label6)
-        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_kind_val_det_btn6)
-        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_kind_val_label6)
-        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_school_val_label6)
-        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_all_val_label6)
-        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_ele_school_val6)
-        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_high_school_val6)
-        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_college_school_val6)
-        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_school_test_val_btn6)
-        Me.maineme_chi_edu_school_val_panel6.Location = New System.Drawing.Point(3, 74)
-        Me.maineme_chi_edu_school_val_panel6.Name = "maineme_chi_edu_school_val_panel6"
-        Me.maineme_chi_edu_school_val_panel6.Size = New System.Drawing.Size(845, 46)
-        Me.maineme_chi_edu_school_val_panel6.TabIndex = 9
-        '
-        'maineme_chi_edu_mid_school_val6
-        '
-        Me.maineme_chi_edu_mid_school_val6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_6BindingSource, "mid_school_val", True))
-        Me.maineme_chi_edu_mid_school_val6.Location = New System.Drawing.Point(290, 19)
-        Me.maineme_chi_edu_mid_school_val6.Name = "maineme_chi_edu_mid_school_val6"
-        Me.maineme_chi_edu_mid_school_val6.Size = New System.Drawing.Size(58, 19)
-        Me.maineme_chi_edu_mid_school_val6.TabIndex = 0
-        '
-        'maineme_chi_edu_kind_school_val6
-        '
-        Me.maineme_chi_edu_kind_school_val6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_6BindingSource, "kind_school_val", True))
-        Me.maineme_chi_edu_kind_school_val6.Location = New System.Drawing.Point(70, 19)
-        Me.maineme_chi_edu_kind_school_val6.Name = "maineme_chi_edu_kind_school_val6"
-        Me.maineme_chi_edu_kind_school_val6.Size = New System.Drawing.Size(58, 19)
-        Me.maineme_chi_edu_kind_school_val6.TabIndex = 1
-        '
-        'maineme_chi_edu_colleges_val_label6
-        '
-        Me.maineme_chi_edu_colleges_val_label6.AutoSize = True
-        Me.maineme_chi_edu_colleges_val_label6.Location = New System.Drawing.Point(620, 3)
-        Me.maineme_chi_edu_colleges_val_label6.Name = "maineme_chi_edu_colleges_val_label6"
-        Me.maineme_chi_edu_colleges_val_label6.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_colleges_val_label6.TabIndex = 2
-        Me.maineme_chi_edu_colleges_val_label6.Text = "大学等"
-        '
-        'maineme_chi_edu_college_val_det_btn6
-        '
-        Me.maineme_chi_edu_college_val_det_btn6.Location = New System.Drawing.Point(570, 18)
-        Me.maineme_chi_edu_college_val_det_btn6.Name = "maineme_chi_edu_college_val_det_btn6"
-        Me.maineme_chi_edu_college_val_det_btn6.Size = New System.Drawing.Size(40, 21)
-        Me.maineme_chi_edu_college_val_det_btn6.TabIndex = 3
-        Me.maineme_chi_edu_college_val_det_btn6.Text = "詳細"
-        Me.maineme_chi_edu_college_val_det_btn6.UseVisualStyleBackColor = True
-        '
-        'maineme_chi_edu_college_val_label6
-        '
-        Me.maineme_chi_edu_college_val_label6.AutoSize = True
-        Me.maineme_chi_edu_college_val_label6.Location = New System.Drawing.Point(510, 3)
-        Me.maineme_chi_edu_college_val_label6.Name = "maineme_chi_edu_college_val_label6"
-        Me.maineme_chi_edu_college_val_label6.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_college_val_label6.TabIndex = 4
-        Me.maineme_chi_edu_college_val_label6.Text = "大学"
-        '
-        'maineme_chi_edu_high_val_det_btn6
-        '
-        Me.maineme_chi_edu_high_val_det_btn6.Location = New System.Drawing.Point(460, 18)
-        Me.maineme_chi_edu_high_val_det_btn6.Name = "maineme_chi_edu_high_val_det_btn6"
-        Me.maineme_chi_edu_high_val_det_btn6.Size = New System.Drawing.Size(40, 21)
-        Me.maineme_chi_edu_high_val_det_btn6.TabIndex = 5
-        Me.maineme_chi_edu_high_val_det_btn6.Text = "詳細"
-        Me.maineme_chi_edu_high_val_det_btn6.UseVisualStyleBackColor = True
-        '
-        'maineme_chi_edu_high_val_label6
-        '
-        Me.maineme_chi_edu_high_val_label6.AutoSize = True
-        Me.maineme_chi_edu_high_val_label6.Location = New System.Drawing.Point(400, 3)
-        Me.maineme_chi_edu_high_val_label6.Name = "maineme_chi_edu_high_val_label6"
-        Me.maineme_chi_edu_high_val_label6.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_high_val_label6.TabIndex = 6
-        Me.maineme_chi_edu_high_val_label6.Text = "高校"
-        '
-        'maineme_chi_edu_mid_val_det_btn6
-        '
-        Me.maineme_chi_edu_mid_val_det_btn6.Location = New System.Drawing.Point(350, 18)
-        Me.maineme_chi_edu_mid_val_det_btn6.Name = "maineme_chi_edu_mid_val_det_btn6"
-        Me.maineme_chi_edu_mid_val_det_btn6.Size = New System.Drawing.Size(40, 21)
-        Me.maineme_chi_edu_mid_val_det_btn6.TabIndex = 7
-        Me.maineme_chi_edu_mid_val_det_btn6.Text = "詳細"
-        Me.maineme_chi_edu_mid_val_det_btn6.UseVisualStyleBackColor = True
-        '
-        'maineme_chi_edu_mid_val_label6
-        '
-        Me.maineme_chi_edu_mid_val_label6.AutoSize = True
-        Me.maineme_chi_edu_mid_val_label6.Location = New System.Drawing.Point(290, 3)
-        Me.maineme_chi_edu_mid_val_label6.Name = "maineme_chi_edu_mid_val_label6"
-        Me.maineme_chi_edu_mid_val_label6.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_mid_val_label6.TabIndex = 8
-        Me.maineme_chi_edu_mid_val_label6.Text = "中学校"
-        '
-        'maineme_chi_edu_ele_val_det_btn6
-        '
-        Me.maineme_chi_edu_ele_val_det_btn6.Location = New System.Drawing.Point(240, 18)
-        Me.maineme_chi_edu_ele_val_det_btn6.Name = "maineme_chi_edu_ele_val_det_btn6"
-        Me.maineme_chi_edu_ele_val_det_btn6.Size = New System.Drawing.Size(40, 21)
-        Me.maineme_chi_edu_ele_val_det_btn6.TabIndex = 9
-        Me.maineme_chi_edu_ele_val_det_btn6.Text = "詳細"
-        Me.maineme_chi_edu_ele_val_det_btn6.UseVisualStyleBackColor = True
-        '
-        'maineme_chi_edu_ele_val_label6
-        '
-        Me.maineme_chi_edu_ele_val_label6.AutoSize = True
-        Me.maineme_chi_edu_ele_val_label6.Location = New System.Drawing.Point(180, 3)
-        Me.maineme_chi_edu_ele_val_label6.Name = "maineme_chi_edu_ele_val_label6"
-        Me.maineme_chi_edu_ele_val_label6.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_ele_val_label6.TabIndex = 10
-        Me.maineme_chi_edu_ele_val_label6.Text = "小学校"
-        '
-        'maineme_chi_edu_kind_val_det_btn6
-        '
-        Me.maineme_chi_edu_kind_val_det_btn6.Location = New System.Drawing.Point(130, 18)
-        Me.maineme_chi_edu_kind_val_det_btn6.Name = "maineme_chi_edu_kind_val_det_btn6"
-        Me.maineme_chi_edu_kind_val_det_btn6.Size = New System.Drawing.Size(40, 21)
-        Me.maineme_chi_edu_kind_val_det_btn6.TabIndex = 11
-        Me.maineme_chi_edu_kind_val_det_btn6.Text = "詳細"
-        Me.maineme_chi_edu_kind_val_det_btn6.UseVisualStyleBackColor = True
-        '
-        'maineme_chi_edu_kind_val_label6
-        '
-        Me.maineme_chi_edu_kind_val_label6.AutoSize = True
-        Me.maineme_chi_edu_kind_val_label6.Location = New System.Drawing.Point(70, 3)
-        Me.maineme_chi_edu_kind_val_label6.Name = "maineme_chi_edu_kind_val_label6"
-        Me.maineme_chi_edu_kind_val_label6.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_kind_val_label6.TabIndex = 12
-        Me.maineme_chi_edu_kind_val_label6.Text = "幼稚園"
-        '
-        'maineme_chi_edu_school_val_label6
-        '
-        Me.maineme_chi_edu_school_val_label6.AutoSize = True
-        Me.maineme_chi_edu_school_val_label6.Location = New System.Drawing.Point(5, 24)
-        Me.maineme_chi_edu_school_val_label6.Name = "maineme_chi_edu_school_val_label6"
-        Me.maineme_chi_edu_school_val_label6.Size = New System.Drawing.Size(60, 12)
-        Me.maineme_chi_edu_school_val_label6.TabIndex = 13
-        Me.maineme_chi_edu_school_val_label6.Text = "教育費"
-        '
-        'maineme_chi_edu_all_val_label6
-        '
-        Me.maineme_chi_edu_all_val_label6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_6BindingSource, "all_val", True))
-        Me.maineme_chi_edu_all_val_label6.Location = New System.Drawing.Point(3, 17)
-        Me.maineme_chi_edu_all_val_label6.Name = "maineme_chi_edu_all_val_label6"
-        Me.maineme_chi_edu_all_val_label6.Size = New System.Drawing.Size(80, 12)
-        Me.maineme_chi_edu_all_val_label6.TabIndex = 14
-        '
-        'maineme_chi_edu_ele_school_val6
-        '
-        Me.maineme_chi_edu_ele_school_val6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_6BindingSource, "ele_school_val", True))
-        Me.maineme_chi_edu_ele_school_val6.Location = New System.Drawing.Point(180, 19)
-        Me.maineme_chi_edu_ele_school_val6.Name = "maineme_chi_edu_ele_school_val6"
-        Me.maineme_chi_edu_ele_school_val6.Size = New System.Drawing.Size(58, 19)
-        Me.maineme_chi_edu_ele_school_val6.TabIndex = 15
-        '
-        'maineme_chi_edu_high_school_val6
-        '
-        Me.maineme_chi_edu_high_school_val6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_6BindingSource, "high_school_val", True))
-        Me.maineme_chi_edu_high_school_val6.Location = New System.Drawing.Point(400, 19)
-        Me.maineme_chi_edu_high_school_val6.Name = "maineme_chi_edu_high_school_val6"
-        Me.maineme_chi_edu_high_school_val6.Size = New System.Drawing.Size(58, 19)
-        Me.maineme_chi_edu_high_school_val6.TabIndex = 16
-        '
-        'maineme_chi_edu_college_school_val6
-        '
-        Me.maineme_chi_edu_college_school_val6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_6BindingSource, "univ_school_val", True))
-        Me.maineme_chi_edu_college_school_val6.Location = New System.Drawing.Point(510, 19)
-        Me.maineme_chi_edu_college_school_val6.Name = "maineme_chi_edu_college_school_val6"
-        Me.maineme_chi_edu_college_school_val6.Size = New System.Drawing.Size(58, 19)
-        Me.maineme_chi_edu_college_school_val6.TabIndex = 17
-        '
-        'maineme_chi_edu_school_test_val_btn6
-        '
-        Me.maineme_chi_edu_school_test_val_btn6.Location = New System.Drawing.Point(620, 17)
-        Me.maineme_chi_edu_school_test_val_btn6.Name = "maineme_chi_edu_school_test_val_btn6"
-        Me.maineme_chi_edu_school_test_val_btn6.Size = New System.Drawing.Size(100, 23)
-        Me.maineme_chi_edu_school_test_val_btn6.TabIndex = 18
-        Me.maineme_chi_edu_school_test_val_btn6.Text = "教育費参考資料"
-        Me.maineme_chi_edu_school_test_val_btn6.UseVisualStyleBackColor = True
-        '
-        'maineme_chi_edu_school_type_panel6
-        '
-        Me.maineme_chi_edu_school_type_panel6.Controls.Add(Me.maineme_chi_edu_area_mno6)
-        Me.maineme_chi_edu_school_type_panel6.Controls.Add(Me.maineme_chi_edu_area_label6)
-        Me.maineme_chi_edu_school_type_panel6.Controls.Add(Me.maineme_chi_edu_study_mno6)
-        Me.maineme_chi_edu_school_type_panel6.Controls.Add(Me.maineme_chi_edu_colleges_label6)
-        Me.maineme_chi_edu_school_type_panel6.Controls.Add(Me.maineme_chi_edu_college_mno6)
-        Me.maineme_chi_edu_school_type_panel6.Controls.Add(Me.maineme_chi_edu_high_school_mno6)
-        Me.maineme_chi_edu_school_type_panel6.Controls.Add(Me.maineme_chi_edu_mid_school_mno6)
-        Me.maineme_chi_edu_school_type_panel6.Controls.Add(Me.maineme_chi_edu_ele_school_mno6)
-        Me.maineme_chi_edu_school_type_panel6.Controls.Add(Me.maineme_chi_edu_kind_school_mno6)
-        Me.maineme_chi_edu_school_type_panel6.Controls.Add(Me.maineme_chi_edu_school_type_label6)
-        Me.maineme_chi_edu_school_type_panel6.Controls.Add(Me.maineme_chi_edu_college_label6)
-        Me.maineme_chi_edu_school_type_panel6.Controls.Add(Me.maineme_chi_edu_high_school_label6)
-        Me.maineme_chi_edu_school_type_panel6.Controls.Add(Me.maineme_chi_edu_mid_school_label6)
-        Me.maineme_chi_edu_school_type_panel6.Controls.Add(Me.maineme_chi_edu_ele_school_label6)
-        Me.maineme_chi_edu_school_type_panel6.Controls.Add(Me.maineme_chi_edu_kind_school_label6)
-        Me.maineme_chi_edu_school_type_panel6.Location = New System.Drawing.Point(3, 26)
-        Me.maineme_chi_edu_school_type_panel6.Name = "maineme_chi_edu_school_type_panel6"
-        Me.maineme_chi_edu_school_type_panel6.Size = New System.Drawing.Size(947, 46)
-        Me.maineme_chi_edu_school_type_panel6.TabIndex = 10
-        '
-        'maineme_chi_edu_area_mno6
-        '
-        Me.maineme_chi_edu_area_mno6.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_6BindingSource, "area_mno", True))
-        Me.maineme_chi_edu_area_mno6.DataSource = Me.Areamst51BindingSource
-        Me.maineme_chi_edu_area_mno6.DisplayMember = "area_name"
-        Me.maineme_chi_edu_area_mno6.FormattingEnabled = True
-        Me.maineme_chi_edu_area_mno6.Location = New System.Drawing.Point(730, 19)
-        Me.maineme_chi_edu_area_mno6.Name = "maineme_chi_edu_area_mno6"
-        Me.maineme_chi_edu_area_mno6.Size = New System.Drawing.Size(100, 20)
-        Me.maineme_chi_edu_area_mno6.TabIndex = 0
-        '
-        'maineme_chi_edu_area_label6
-        '
-        Me.maineme_chi_edu_area_label6.AutoSize = True
-        Me.maineme_chi_edu_area_label6.Location = New System.Drawing.Point(730, 3)
-        Me.maineme_chi_edu_area_label6.Name = "maineme_chi_edu_area_label6"
-        Me.maineme_chi_edu_area_label6.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_area_label6.TabIndex = 1
-        Me.maineme_chi_edu_area_label6.Text = "住まい"
-        '
-        'maineme_chi_edu_study_mno6
-        '
-        Me.maineme_chi_edu_study_mno6.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_6BindingSource, "study_mno", True))
-        Me.maineme_chi_edu_study_mno6.DataSource = Me.Studymst51BindingSource
-        Me.maineme_chi_edu_study_mno6.DisplayMember = "study_name"
-        Me.maineme_chi_edu_study_mno6.FormattingEnabled = True
-        Me.maineme_chi_edu_study_mno6.Location = New System.Drawing.Point(620, 19)
-        Me.maineme_chi_edu_study_mno6.Name = "maineme_chi_edu_study_mno6"
-        Me.maineme_chi_edu_study_mno6.Size = New System.Drawing.Size(100, 20)
-        Me.maineme_chi_edu_study_mno6.TabIndex = 2
-        '
         'maineme_chi_edu_colleges_label6
         '
         Me.maineme_chi_edu_colleges_label6.AutoSize = True
@@ -9001,6 +8590,721 @@ Partial Class Form1
         Me.maininc_arrd_found_combo.Name = "maininc_arrd_found_combo"
         Me.maininc_arrd_found_combo.Size = New System.Drawing.Size(100, 20)
         Me.maininc_arrd_found_combo.TabIndex = 1
+        '
+        'maininc_arrd_found
+        '
+        Me.maininc_arrd_found.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Arrdfoundtbl2BindingSource, "death_arr_fund_val", True))
+        Me.maininc_arrd_found.Location = New System.Drawing.Point(183, 18)
+        Me.maininc_arrd_found.Name = "maininc_arrd_found"
+        Me.maininc_arrd_found.Size = New System.Drawing.Size(90, 19)
+        Me.maininc_arrd_found.TabIndex = 2
+        '
+        'maininc_arrd_found_end_panel
+        '
+        Me.maininc_arrd_found_end_panel.Location = New System.Drawing.Point(3, 1005)
+        Me.maininc_arrd_found_end_panel.Name = "maininc_arrd_found_end_panel"
+        Me.maininc_arrd_found_end_panel.Size = New System.Drawing.Size(969, 2)
+        Me.maininc_arrd_found_end_panel.TabIndex = 8
+        '
+        'maininc_arrd_found_c1_panel
+        '
+        Me.maininc_arrd_found_c1_panel.Controls.Add(Me.maininc_arrd_found_c1_all_group)
+        Me.maininc_arrd_found_c1_panel.Location = New System.Drawing.Point(3, 1011)
+        Me.maininc_arrd_found_c1_panel.Name = "maininc_arrd_found_c1_panel"
+        Me.maininc_arrd_found_c1_panel.Size = New System.Drawing.Size(969, 67)
+        Me.maininc_arrd_found_c1_panel.TabIndex = 9
+        '
+        'maininc_arrd_found_c1_all_group
+        '
+        Me.maininc_arrd_found_c1_all_group.Controls.Add(Me.maininc_arrd_found_c1_chk)
+        Me.maininc_arrd_found_c1_all_group.Controls.Add(Me.maininc_arrd_found_c1_combo)
+        Me.maininc_arrd_found_c1_all_group.Controls.Add(Me.maininc_arrd_found_c1_bef_label)
+        Me.maininc_arrd_found_c1_all_group.Controls.Add(Me.maininc_arrd_found_c1_bef)
+        Me.maininc_arrd_found_c1_all_group.Controls.Add(Me.maininc_arrd_found_c1_aft_label)
+        Me.maininc_arrd_found_c1_all_group.Controls.Add(Me.maininc_arrd_found_c1_aft)
+        Me.maininc_arrd_found_c1_all_group.Controls.Add(Me.maininc_arrd_found_c1_all_panel)
+        Me.maininc_arrd_found_c1_all_group.Location = New System.Drawing.Point(3, 3)
+        Me.maininc_arrd_found_c1_all_group.Name = "maininc_arrd_found_c1_all_group"
+        Me.maininc_arrd_found_c1_all_group.Size = New System.Drawing.Size(963, 57)
+        Me.maininc_arrd_found_c1_all_group.TabIndex = 0
+        Me.maininc_arrd_found_c1_all_group.TabStop = False
+        Me.maininc_arrd_found_c1_all_group.Text = " 介護にまつわる費用１ "
+        '
+        'maininc_arrd_found_c1_chk
+        '
+        Me.maininc_arrd_found_c1_chk.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Emergencypattbl2BindingSource, "arrd_found_c1_chk", True))
+        Me.maininc_arrd_found_c1_chk.AutoSize = True
+        Me.maininc_arrd_found_c1_chk.Location = New System.Drawing.Point(6, 20)
+        Me.maininc_arrd_found_c1_chk.Name = "maininc_arrd_found_c1_chk"
+        Me.maininc_arrd_found_c1_chk.Size = New System.Drawing.Size(65, 16)
+        Me.maininc_arrd_found_c1_chk.TabIndex = 0
+        Me.maininc_arrd_found_c1_chk.Text = "該当なし"
+        Me.maininc_arrd_found_c1_chk.UseVisualStyleBackColor = True
+        '
+        'maininc_arrd_found_c1_combo
+        '
+        Me.maininc_arrd_found_c1_combo.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Arrdfoundtbl2BindingSource, "care_exist1", True))
+        Me.maininc_arrd_found_c1_combo.DataSource = Me.Preparamst3BindingSource
+        Me.maininc_arrd_found_c1_combo.DisplayMember = "prepara_name"
+        Me.maininc_arrd_found_c1_combo.FormattingEnabled = True
+        Me.maininc_arrd_found_c1_combo.Location = New System.Drawing.Point(77, 18)
+        Me.maininc_arrd_found_c1_combo.Name = "maininc_arrd_found_c1_combo"
+        Me.maininc_arrd_found_c1_combo.Size = New System.Drawing.Size(100, 20)
+        Me.maininc_arrd_found_c1_combo.TabIndex = 1
+        '
+        'maininc_arrd_found_c1_bef_label
+        '
+        Me.maininc_arrd_found_c1_bef_label.AutoSize = True
+        Me.maininc_arrd_found_c1_bef_label.Location = New System.Drawing.Point(183, 22)
+        Me.maininc_arrd_found_c1_bef_label.Name = "maininc_arrd_found_c1_bef_label"
+        Me.maininc_arrd_found_c1_bef_label.Size = New System.Drawing.Size(50, 12)
+        Me.maininc_arrd_found_c1_bef_label.TabIndex = 2
+        Me.maininc_arrd_found_c1_bef_label.Text = "65歳未満"
+        '
+        'maininc_arrd_found_c1_bef
+        '
+        Me.maininc_arrd_found_c1_bef.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Arrdfoundtbl2BindingSource, "care_u65_val", True))
+        Me.maininc_arrd_found_c1_bef.Location = New System.Drawing.Point(235, 18)
+        Me.maininc_arrd_found_c1_bef.Name = "maininc_arrd_found_c1_bef"
+        Me.maininc_arrd_found_c1_bef.Size = New System.Drawing.Size(90, 19)
+        Me.maininc_arrd_found_c1_bef.TabIndex = 3
+        '
+        'maininc_arrd_found_c1_aft_label
+        '
+        Me.maininc_arrd_found_c1_aft_label.AutoSize = True
+        Me.maininc_arrd_found_c1_aft_label.Location = New System.Drawing.Point(331, 22)
+        Me.maininc_arrd_found_c1_aft_label.Name = "maininc_arrd_found_c1_aft_label"
+        Me.maininc_arrd_found_c1_aft_label.Size = New System.Drawing.Size(50, 12)
+        Me.maininc_arrd_found_c1_aft_label.TabIndex = 4
+        Me.maininc_arrd_found_c1_aft_label.Text = "65歳以上"
+        '
+        'maininc_arrd_found_c1_aft
+        '
+        Me.maininc_arrd_found_c1_aft.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Arrdfoundtbl2BindingSource, "care_o65_val", True))
+        Me.maininc_arrd_found_c1_aft.Location = New System.Drawing.Point(383, 18)
+        Me.maininc_arrd_found_c1_aft.Name = "maininc_arrd_found_c1_aft"
+        Me.maininc_arrd_found_c1_aft.Size = New System.Drawing.Size(90, 19)
+        Me.maininc_arrd_found_c1_aft.TabIndex = 5
+        '
+        'maininc_arrd_found_c1_all_panel
+        '
+        Me.maininc_arrd_found_c1_all_panel.Controls.Add(Me.maininc_arrd_found_c1_all_label)
+        Me.maininc_arrd_found_c1_all_panel.Controls.Add(Me.maininc_arrd_found_c1_all)
+        Me.maininc_arrd_found_c1_all_panel.Location = New System.Drawing.Point(479, 18)
+        Me.maininc_arrd_found_c1_all_panel.Name = "maininc_arrd_found_c1_all_panel"
+        Me.maininc_arrd_found_c1_all_panel.Size = New System.Drawing.Size(250, 29)
+        Me.maininc_arrd_found_c1_all_panel.TabIndex = 6
+        '
+        'maininc_arrd_found_c1_all_label
+        '
+        Me.maininc_arrd_found_c1_all_label.AutoSize = True
+        Me.maininc_arrd_found_c1_all_label.Location = New System.Drawing.Point(3, 7)
+        Me.maininc_arrd_found_c1_all_label.Name = "maininc_arrd_found_c1_all_label"
+        Me.maininc_arrd_found_c1_all_label.Size = New System.Drawing.Size(146, 12)
+        Me.maininc_arrd_found_c1_all_label.TabIndex = 0
+        Me.maininc_arrd_found_c1_all_label.Text = "介護にまつわる費用１合計"
+        '
+        'maininc_arrd_found_c1_all
+        '
+        Me.maininc_arrd_found_c1_all.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Arrdfoundtbl2BindingSource, "care_val1", True))
+        Me.maininc_arrd_found_c1_all.Location = New System.Drawing.Point(151, 3)
+        Me.maininc_arrd_found_c1_all.Name = "maininc_arrd_found_c1_all"
+        Me.maininc_arrd_found_c1_all.ReadOnly = True
+        Me.maininc_arrd_found_c1_all.Size = New System.Drawing.Size(90, 19)
+        Me.maininc_arrd_found_c1_all.TabIndex = 1
+        '
+        'maininc_arrd_found_c2_panel
+        '
+        Me.maininc_arrd_found_c2_panel.Controls.Add(Me.maininc_arrd_found_c2_group)
+        Me.maininc_arrd_found_c2_panel.Location = New System.Drawing.Point(3, 1082)
+        Me.maininc_arrd_found_c2_panel.Name = "maininc_arrd_found_c2_panel"
+        Me.maininc_arrd_found_c2_panel.Size = New System.Drawing.Size(969, 58)
+        Me.maininc_arrd_found_c2_panel.TabIndex = 10
+        '
+        'maininc_arrd_found_c2_group
+        '
+        Me.maininc_arrd_found_c2_group.Controls.Add(Me.maininc_arrd_found_c2_chk)
+        Me.maininc_arrd_found_c2_group.Controls.Add(Me.maininc_arrd_found_c2_combo)
+        Me.maininc_arrd_found_c2_group.Controls.Add(Me.maininc_arrd_found_c2)
+        Me.maininc_arrd_found_c2_group.Location = New System.Drawing.Point(3, 3)
+        Me.maininc_arrd_found_c2_group.Name = "maininc_arrd_found_c2_group"
+        Me.maininc_arrd_found_c2_group.Size = New System.Drawing.Size(963, 48)
+        Me.maininc_arrd_found_c2_group.TabIndex = 0
+        Me.maininc_arrd_found_c2_group.TabStop = False
+        Me.maininc_arrd_found_c2_group.Text = " 介護にまつわる費用２ "
+        '
+        'maininc_arrd_found_c2_chk
+        '
+        Me.maininc_arrd_found_c2_chk.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Emergencypattbl2BindingSource, "arrd_found_c2_chk", True))
+        Me.maininc_arrd_found_c2_chk.AutoSize = True
+        Me.maininc_arrd_found_c2_chk.Location = New System.Drawing.Point(6, 20)
+        Me.maininc_arrd_found_c2_chk.Name = "maininc_arrd_found_c2_chk"
+        Me.maininc_arrd_found_c2_chk.Size = New System.Drawing.Size(65, 16)
+        Me.maininc_arrd_found_c2_chk.TabIndex = 0
+        Me.maininc_arrd_found_c2_chk.Text = "該当なし"
+        Me.maininc_arrd_found_c2_chk.UseVisualStyleBackColor = True
+        '
+        'maininc_arrd_found_c2_combo
+        '
+        Me.maininc_arrd_found_c2_combo.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Arrdfoundtbl2BindingSource, "care_exist2", True))
+        Me.maininc_arrd_found_c2_combo.DataSource = Me.Preparamst4BindingSource
+        Me.maininc_arrd_found_c2_combo.DisplayMember = "prepara_name"
+        Me.maininc_arrd_found_c2_combo.FormattingEnabled = True
+        Me.maininc_arrd_found_c2_combo.Location = New System.Drawing.Point(77, 18)
+        Me.maininc_arrd_found_c2_combo.Name = "maininc_arrd_found_c2_combo"
+        Me.maininc_arrd_found_c2_combo.Size = New System.Drawing.Size(100, 20)
+        Me.maininc_arrd_found_c2_combo.TabIndex = 1
+        '
+        'maininc_arrd_found_c2
+        '
+        Me.maininc_arrd_found_c2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Arrdfoundtbl2BindingSource, "care_val2", True))
+        Me.maininc_arrd_found_c2.Location = New System.Drawing.Point(183, 18)
+        Me.maininc_arrd_found_c2.Name = "maininc_arrd_found_c2"
+        Me.maininc_arrd_found_c2.Size = New System.Drawing.Size(90, 19)
+        Me.maininc_arrd_found_c2.TabIndex = 2
+        '
+        'maininc_child_lifeeve_tab
+        '
+        Me.maininc_child_lifeeve_tab.Controls.Add(Me.maininc_child_lifeeve_panel)
+        Me.maininc_child_lifeeve_tab.Location = New System.Drawing.Point(4, 22)
+        Me.maininc_child_lifeeve_tab.Name = "maininc_child_lifeeve_tab"
+        Me.maininc_child_lifeeve_tab.Size = New System.Drawing.Size(1000, 474)
+        Me.maininc_child_lifeeve_tab.TabIndex = 11
+        Me.maininc_child_lifeeve_tab.Text = "本就労不能　お子様"
+        Me.maininc_child_lifeeve_tab.UseVisualStyleBackColor = True
+        '
+        'maininc_child_lifeeve_panel
+        '
+        Me.maininc_child_lifeeve_panel.Controls.Add(Me.maininc_child_edu_panel)
+        Me.maininc_child_lifeeve_panel.Controls.Add(Me.maininc_child_mar_panel)
+        Me.maininc_child_lifeeve_panel.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.maininc_child_lifeeve_panel.AutoScroll = True
+        Me.maininc_child_lifeeve_panel.Name = "maininc_child_lifeeve_panel"
+        Me.maininc_child_lifeeve_panel.TabIndex = 0
+        '
+        'maininc_child_edu_panel
+        '
+        Me.maininc_child_edu_panel.Controls.Add(Me.maininc_child_edu_group)
+        Me.maininc_child_edu_panel.Location = New System.Drawing.Point(3, 3)
+        Me.maininc_child_edu_panel.Name = "maininc_child_edu_panel"
+        Me.maininc_child_edu_panel.Size = New System.Drawing.Size(969, 1111)
+        Me.maininc_child_edu_panel.TabIndex = 0
+        '
+        'maininc_child_edu_group
+        '
+        Me.maininc_child_edu_group.Controls.Add(Me.maininc_child_edu_chk)
+        Me.maininc_child_edu_group.Controls.Add(Me.maininc_child_edu_kind_att_label)
+        Me.maininc_child_edu_group.Controls.Add(Me.maininc_chi_edu7)
+        Me.maininc_child_edu_group.Controls.Add(Me.maininc_chi_edu8)
+        Me.maininc_child_edu_group.Controls.Add(Me.maininc_chi_edu6)
+        Me.maininc_child_edu_group.Controls.Add(Me.maininc_chi_edu5)
+        Me.maininc_child_edu_group.Controls.Add(Me.maininc_chi_edu4)
+        Me.maininc_child_edu_group.Controls.Add(Me.maininc_chi_edu3)
+        Me.maininc_child_edu_group.Controls.Add(Me.maininc_chi_edu2)
+        Me.maininc_child_edu_group.Controls.Add(Me.maininc_chi_edu1)
+        Me.maininc_child_edu_group.Controls.Add(Me.maininc_child_edu_all_panel)
+        Me.maininc_child_edu_group.Location = New System.Drawing.Point(3, 3)
+        Me.maininc_child_edu_group.Name = "maininc_child_edu_group"
+        Me.maininc_child_edu_group.Size = New System.Drawing.Size(963, 1101)
+        Me.maininc_child_edu_group.TabIndex = 0
+        Me.maininc_child_edu_group.TabStop = False
+        Me.maininc_child_edu_group.Text = " お子様の教育 "
+        '
+        'maininc_child_edu_chk
+        '
+        Me.maininc_child_edu_chk.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Emergencypattbl2BindingSource, "child_edu_chk", True))
+        Me.maininc_child_edu_chk.AutoSize = True
+        Me.maininc_child_edu_chk.Location = New System.Drawing.Point(6, 20)
+        Me.maininc_child_edu_chk.Name = "maininc_child_edu_chk"
+        Me.maininc_child_edu_chk.Size = New System.Drawing.Size(65, 16)
+        Me.maininc_child_edu_chk.TabIndex = 0
+        Me.maininc_child_edu_chk.Text = "該当なし"
+        Me.maininc_child_edu_chk.UseVisualStyleBackColor = True
+        '
+        'maininc_child_edu_kind_att_label
+        '
+        Me.maininc_child_edu_kind_att_label.AutoSize = True
+        Me.maininc_child_edu_kind_att_label.Location = New System.Drawing.Point(77, 22)
+        Me.maininc_child_edu_kind_att_label.Name = "maininc_child_edu_kind_att_label"
+        Me.maininc_child_edu_kind_att_label.Size = New System.Drawing.Size(290, 12)
+        Me.maininc_child_edu_kind_att_label.TabIndex = 1
+        Me.maininc_child_edu_kind_att_label.Text = "※幼稚園から大学までの教育費を入力してください。"
+        '
+        'maininc_chi_edu7
+        '
+        Me.maininc_chi_edu7.Controls.Add(Me.maininc_chi_edu_grade_label7)
+        Me.maininc_chi_edu7.Controls.Add(Me.maininc_chi_edu_year_label7)
+        Me.maininc_chi_edu7.Controls.Add(Me.maininc_chi_edu_year_text7)
+        Me.maininc_chi_edu7.Controls.Add(Me.maininc_chi_edu_status_label7)
+        Me.maininc_chi_edu7.Controls.Add(Me.maininc_chi_edu_status_combo7)
+        Me.maininc_chi_edu7.Controls.Add(Me.maininc_chi_edu_fs_age_label7)
+        Me.maininc_chi_edu7.Controls.Add(Me.maininc_chi_edu_age_label7)
+        Me.maininc_chi_edu7.Controls.Add(Me.maininc_chi_edu_fsno_label7)
+        Me.maininc_chi_edu7.Controls.Add(Me.maininc_chi_edu_fsno_text7)
+        Me.maininc_chi_edu7.Controls.Add(Me.maininc_chi_edu_school_val_panel7)
+        Me.maininc_chi_edu7.Controls.Add(Me.maininc_chi_edu_school_type_panel7)
+        Me.maininc_chi_edu7.Controls.Add(Me.maininc_chi_edu_all_val_panel7)
+        Me.maininc_chi_edu7.Location = New System.Drawing.Point(6, 38)
+        Me.maininc_chi_edu7.Name = "maininc_chi_edu7"
+        Me.maininc_chi_edu7.Size = New System.Drawing.Size(951, 124)
+        Me.maininc_chi_edu7.TabIndex = 2
+        '
+        'maininc_chi_edu_grade_label7
+        '
+        Me.maininc_chi_edu_grade_label7.AutoSize = True
+        Me.maininc_chi_edu_grade_label7.Location = New System.Drawing.Point(413, 8)
+        Me.maininc_chi_edu_grade_label7.Name = "maininc_chi_edu_grade_label7"
+        Me.maininc_chi_edu_grade_label7.Size = New System.Drawing.Size(30, 12)
+        Me.maininc_chi_edu_grade_label7.TabIndex = 0
+        Me.maininc_chi_edu_grade_label7.Text = "年生"
+        '
+        'maininc_chi_edu_year_label7
+        '
+        Me.maininc_chi_edu_year_label7.AutoSize = True
+        Me.maininc_chi_edu_year_label7.Location = New System.Drawing.Point(351, 8)
+        Me.maininc_chi_edu_year_label7.Name = "maininc_chi_edu_year_label7"
+        Me.maininc_chi_edu_year_label7.Size = New System.Drawing.Size(30, 12)
+        Me.maininc_chi_edu_year_label7.TabIndex = 1
+        Me.maininc_chi_edu_year_label7.Text = "学年"
+        '
+        'maininc_chi_edu_year_text7
+        '
+        Me.maininc_chi_edu_year_text7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_7BindingSource, "sch_status_grade", True))
+        Me.maininc_chi_edu_year_text7.Location = New System.Drawing.Point(387, 8)
+        Me.maininc_chi_edu_year_text7.Name = "maininc_chi_edu_year_text7"
+        Me.maininc_chi_edu_year_text7.Size = New System.Drawing.Size(20, 12)
+        Me.maininc_chi_edu_year_text7.TabIndex = 2
+        '
+        'maininc_chi_edu_status_label7
+        '
+        Me.maininc_chi_edu_status_label7.AutoSize = True
+        Me.maininc_chi_edu_status_label7.Location = New System.Drawing.Point(229, 8)
+        Me.maininc_chi_edu_status_label7.Name = "maininc_chi_edu_status_label7"
+        Me.maininc_chi_edu_status_label7.Size = New System.Drawing.Size(50, 12)
+        Me.maininc_chi_edu_status_label7.TabIndex = 3
+        Me.maininc_chi_edu_status_label7.Text = "就学状況"
+        '
+        'maininc_chi_edu_status_combo7
+        '
+        Me.maininc_chi_edu_status_combo7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_7BindingSource, "sch_status_mno", True))
+        Me.maininc_chi_edu_status_combo7.Location = New System.Drawing.Point(285, 8)
+        Me.maininc_chi_edu_status_combo7.Name = "maininc_chi_edu_status_combo7"
+        Me.maininc_chi_edu_status_combo7.Size = New System.Drawing.Size(60, 12)
+        Me.maininc_chi_edu_status_combo7.TabIndex = 4
+        '
+        'maininc_chi_edu_fs_age_label7
+        '
+        Me.maininc_chi_edu_fs_age_label7.AutoSize = True
+        Me.maininc_chi_edu_fs_age_label7.Location = New System.Drawing.Point(183, 8)
+        Me.maininc_chi_edu_fs_age_label7.Name = "maininc_chi_edu_fs_age_label7"
+        Me.maininc_chi_edu_fs_age_label7.Size = New System.Drawing.Size(40, 12)
+        Me.maininc_chi_edu_fs_age_label7.TabIndex = 5
+        '
+        'maininc_chi_edu_age_label7
+        '
+        Me.maininc_chi_edu_age_label7.AutoSize = True
+        Me.maininc_chi_edu_age_label7.Location = New System.Drawing.Point(147, 8)
+        Me.maininc_chi_edu_age_label7.Name = "maininc_chi_edu_age_label7"
+        Me.maininc_chi_edu_age_label7.Size = New System.Drawing.Size(30, 12)
+        Me.maininc_chi_edu_age_label7.TabIndex = 6
+        Me.maininc_chi_edu_age_label7.Text = "年齢"
+        '
+        'maininc_chi_edu_fsno_label7
+        '
+        Me.maininc_chi_edu_fsno_label7.AutoSize = True
+        Me.maininc_chi_edu_fsno_label7.Location = New System.Drawing.Point(5, 8)
+        Me.maininc_chi_edu_fsno_label7.Name = "maininc_chi_edu_fsno_label7"
+        Me.maininc_chi_edu_fsno_label7.Size = New System.Drawing.Size(40, 12)
+        Me.maininc_chi_edu_fsno_label7.TabIndex = 7
+        Me.maininc_chi_edu_fsno_label7.Text = "お子様"
+        '
+        'maininc_chi_edu_fsno_text7
+        '
+        Me.maininc_chi_edu_fsno_text7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_7BindingSource, "child_edu_fs_no", True))
+        Me.maininc_chi_edu_fsno_text7.Location = New System.Drawing.Point(51, 8)
+        Me.maininc_chi_edu_fsno_text7.Name = "maininc_chi_edu_fsno_text7"
+        Me.maininc_chi_edu_fsno_text7.Size = New System.Drawing.Size(90, 12)
+        Me.maininc_chi_edu_fsno_text7.TabIndex = 8
+        '
+        'maininc_chi_edu_school_val_panel7
+        '
+        Me.maininc_chi_edu_school_val_panel7.Controls.Add(Me.maininc_chi_edu_kind_school_val7)
+        Me.maininc_chi_edu_school_val_panel7.Controls.Add(Me.maininc_chi_edu_colleges_val_label7)
+        Me.maininc_chi_edu_school_val_panel7.Controls.Add(Me.maininc_chi_edu_college_val_det_btn7)
+        Me.maininc_chi_edu_school_val_panel7.Controls.Add(Me.maininc_chi_edu_college_val_label7)
+        Me.maininc_chi_edu_school_val_panel7.Controls.Add(Me.maininc_chi_edu_high_val_det_btn7)
+        Me.maininc_chi_edu_school_val_panel7.Controls.Add(Me.maininc_chi_edu_high_val_label7)
+        Me.maininc_chi_edu_school_val_panel7.Controls.Add(Me.maininc_chi_edu_mid_val_det_btn7)
+        Me.maininc_chi_edu_school_val_panel7.Controls.Add(Me.maininc_chi_edu_mid_val_label7)
+        Me.maininc_chi_edu_school_val_panel7.Controls.Add(Me.maininc_chi_edu_ele_val_det_btn7)
+        Me.maininc_chi_edu_school_val_panel7.Controls.Add(Me.maininc_chi_edu_ele_val_label7)
+        Me.maininc_chi_edu_school_val_panel7.Controls.Add(Me.maininc_chi_edu_kind_val_det_btn7)
+        Me.maininc_chi_edu_school_val_panel7.Controls.Add(Me.maininc_chi_edu_kind_val_label7)
+        Me.maininc_chi_edu_school_val_panel7.Controls.Add(Me.maininc_chi_edu_school_val_label7)
+        Me.maininc_chi_edu_school_val_panel7.Controls.Add(Me.maininc_chi_edu_all_val_label7)
+        Me.maininc_chi_edu_school_val_panel7.Controls.Add(Me.maininc_chi_edu_ele_school_val7)
+        Me.maininc_chi_edu_school_val_panel7.Controls.Add(Me.maininc_chi_edu_mid_school_val7)
+        Me.maininc_chi_edu_school_val_panel7.Controls.Add(Me.maininc_chi_edu_high_school_val7)
+        Me.maininc_chi_edu_school_val_panel7.Controls.Add(Me.maininc_chi_edu_college_school_val7)
+        Me.maininc_chi_edu_school_val_panel7.Controls.Add(Me.maininc_chi_edu_school_test_val_btn7)
+        Me.maininc_chi_edu_school_val_panel7.Location = New System.Drawing.Point(3, 74)
+        Me.maininc_chi_edu_school_val_panel7.Name = "maininc_chi_edu_school_val_panel7"
+        Me.maininc_chi_edu_school_val_panel7.Size = New System.Drawing.Size(845, 46)
+        Me.maininc_chi_edu_school_val_panel7.TabIndex = 9
+        '
+        'maininc_chi_edu_kind_school_val7
+        '
+        Me.maininc_chi_edu_kind_school_val7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_7BindingSource, "kind_school_val", True))
+        Me.maininc_chi_edu_kind_school_val7.Location = New System.Drawing.Point(70, 19)
+        Me.maininc_chi_edu_kind_school_val7.Name = "maininc_chi_edu_kind_school_val7"
+        Me.maininc_chi_edu_kind_school_val7.Size = New System.Drawing.Size(58, 19)
+        Me.maininc_chi_edu_kind_school_val7.TabIndex = 0
+        '
+        'maininc_chi_edu_colleges_val_label7
+        '
+        Me.maininc_chi_edu_colleges_val_label7.AutoSize = True
+        Me.maininc_chi_edu_colleges_val_label7.Location = New System.Drawing.Point(620, 3)
+        Me.maininc_chi_edu_colleges_val_label7.Name = "maininc_chi_edu_colleges_val_label7"
+        Me.maininc_chi_edu_colleges_val_label7.Size = New System.Drawing.Size(100, 12)
+        Me.maininc_chi_edu_colleges_val_label7.TabIndex = 1
+        Me.maininc_chi_edu_colleges_val_label7.Text = "大学等"
+        '
+        'maininc_chi_edu_college_val_det_btn7
+        '
+        Me.maininc_chi_edu_college_val_det_btn7.Location = New System.Drawing.Point(570, 18)
+        Me.maininc_chi_edu_college_val_det_btn7.Name = "maininc_chi_edu_college_val_det_btn7"
+        Me.maininc_chi_edu_college_val_det_btn7.Size = New System.Drawing.Size(40, 21)
+        Me.maininc_chi_edu_college_val_det_btn7.TabIndex = 2
+        Me.maininc_chi_edu_college_val_det_btn7.Text = "詳細"
+        Me.maininc_chi_edu_college_val_det_btn7.UseVisualStyleBackColor = True
+        '
+        'maininc_chi_edu_college_val_label7
+        '
+        Me.maininc_chi_edu_college_val_label7.AutoSize = True
+        Me.maininc_chi_edu_college_val_label7.Location = New System.Drawing.Point(510, 3)
+        Me.maininc_chi_edu_college_val_label7.Name = "maininc_chi_edu_college_val_label7"
+        Me.maininc_chi_edu_college_val_label7.Size = New System.Drawing.Size(100, 12)
+        Me.maininc_chi_edu_college_val_label7.TabIndex = 3
+        Me.maininc_chi_edu_college_val_label7.Text = "大学"
+        '
+        'maininc_chi_edu_high_val_det_btn7
+        '
+        Me.maininc_chi_edu_high_val_det_btn7.Location = New System.Drawing.Point(460, 18)
+        Me.maininc_chi_edu_high_val_det_btn7.Name = "maininc_chi_edu_high_val_det_btn7"
+        Me.maininc_chi_edu_high_val_det_btn7.Size = New System.Drawing.Size(40, 21)
+        Me.maininc_chi_edu_high_val_det_btn7.TabIndex = 4
+        Me.maininc_chi_edu_high_val_det_btn7.Text = "詳細"
+        Me.maininc_chi_edu_high_val_det_btn7.UseVisualStyleBackColor = True
+        '
+        'maininc_chi_edu_high_val_label7
+        '
+        Me.maininc_chi_edu_high_val_label7.AutoSize = True
+        Me.maininc_chi_edu_high_val_label7.Location = New System.Drawing.Point(400, 3)
+        Me.maininc_chi_edu_high_val_label7.Name = "maininc_chi_edu_high_val_label7"
+        Me.maininc_chi_edu_high_val_label7.Size = New System.Drawing.Size(100, 12)
+        Me.maininc_chi_edu_high_val_label7.TabIndex = 5
+        Me.maininc_chi_edu_high_val_label7.Text = "高校"
+        '
+        'maininc_chi_edu_mid_val_det_btn7
+        '
+        Me.maininc_chi_edu_mid_val_det_btn7.Location = New System.Drawing.Point(350, 18)
+        Me.maininc_chi_edu_mid_val_det_btn7.Name = "maininc_chi_edu_mid_val_det_btn7"
+        Me.maininc_chi_edu_mid_val_det_btn7.Size = New System.Drawing.Size(40, 21)
+        Me.maininc_chi_edu_mid_val_det_btn7.TabIndex = 6
+        Me.maininc_chi_edu_mid_val_det_btn7.Text = "詳細"
+        Me.maininc_chi_edu_mid_val_det_btn7.UseVisualStyleBackColor = True
+        '
+        'maininc_chi_edu_mid_val_label7
+        '
+        Me.maininc_chi_edu_mid_val_label7.AutoSize = True
+        Me.maininc_chi_edu_mid_val_label7.Location = New System.Drawing.Point(290, 3)
+        Me.maininc_chi_edu_mid_val_label7.Name = "maininc_chi_edu_mid_val_label7"
+        Me.maininc_chi_edu_mid_val_label7.Size = New System.Drawing.Size(100, 12)
+        Me.maininc_chi_edu_mid_val_label7.TabIndex = 7
+        Me.maininc_chi_edu_mid_val_label7.Text = "中学校"
+        '
+        'maininc_chi_edu_ele_val_det_btn7
+        '
+        Me.maininc_chi_edu_ele_val_det_btn7.Location = New System.Drawing.Point(240, 18)
+        Me.maininc_chi_edu_ele_val_det_btn7.Name = "maininc_chi_edu_ele_val_det_btn7"
+        Me.maininc_chi_edu_ele_val_det_btn7.Size = New System.Drawing.Size(40, 21)
+        Me.maininc_chi_edu_ele_val_det_btn7.TabIndex = 8
+        Me.maininc_chi_edu_ele_val_det_btn7.Text = "詳細"
+        Me.maininc_chi_edu_ele_val_det_btn7.UseVisualStyleBackColor = True
+        '
+        'maininc_chi_edu_ele_val_label7
+        '
+        Me.maininc_chi_edu_ele_val_label7.AutoSize = True
+        Me.maininc_chi_edu_ele_val_label7.Location = New System.Drawing.Point(180, 3)
+        Me.maininc_chi_edu_ele_val_label7.Name = "maininc_chi_edu_ele_val_label7"
+        Me.maininc_chi_edu_ele_val_label7.Size = New System.Drawing.Size(100, 12)
+        Me.maininc_chi_edu_ele_val_label7.TabIndex = 9
+        Me.maininc_chi_edu_ele_val_label7.Text = "小学校"
+        '
+        'maininc_chi_edu_kind_val_det_btn7
+        '
+        Me.maininc_chi_edu_kind_val_det_btn7.Location = New System.Drawing.Point(130, 18)
+        Me.maininc_chi_edu_kind_val_det_btn7.Name = "maininc_chi_edu_kind_val_det_btn7"
+        Me.maininc_chi_edu_kind_val_det_btn7.Size = New System.Drawing.Size(40, 21)
+        Me.maininc_chi_edu_kind_val_det_btn7.TabIndex = 10
+        Me.maininc_chi_edu_kind_val_det_btn7.Text = "詳細"
+        Me.maininc_chi_edu_kind_val_det_btn7.UseVisualStyleBackColor = True
+        '
+        'maininc_chi_edu_kind_val_label7
+        '
+        Me.maininc_chi_edu_kind_val_label7.AutoSize = True
+        Me.maininc_chi_edu_kind_val_label7.Location = New System.Drawing.Point(70, 3)
+        Me.maininc_chi_edu_kind_val_label7.Name = "maininc_chi_edu_kind_val_label7"
+        Me.maininc_chi_edu_kind_val_label7.Size = New System.Drawing.Size(100, 12)
+        Me.maininc_chi_edu_kind_val_label7.TabIndex = 11
+        Me.maininc_chi_edu_kind_val_label7.Text = "幼稚園"
+        '
+        'maininc_chi_edu_school_val_label7
+        '
+        Me.maininc_chi_edu_school_val_label7.AutoSize = True
+        Me.maininc_chi_edu_school_val_label7.Location = New System.Drawing.Point(5, 24)
+        Me.maininc_chi_edu_school_val_label7.Name = "maininc_chi_edu_school_val_label7"
+        Me.maininc_chi_edu_school_val_label7.Size = New System.Drawing.Size(60, 12)
+        Me.maininc_chi_edu_school_val_label7.TabIndex = 12
+        Me.maininc_chi_edu_school_val_label7.Text = "教育費"
+        '
+        'maininc_chi_edu_all_val_label7
+        '
+        Me.maininc_chi_edu_all_val_label7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_7BindingSource, "all_val", True))
+        Me.maininc_chi_edu_all_val_label7.Location = New System.Drawing.Point(3, 17)
+        Me.maininc_chi_edu_all_val_label7.Name = "maininc_chi_edu_all_val_label7"
+        Me.maininc_chi_edu_all_val_label7.Size = New System.Drawing.Size(80, 12)
+        Me.maininc_chi_edu_all_val_label7.TabIndex = 13
+        '
+        'maininc_chi_edu_ele_school_val7
+        '
+        Me.maininc_chi_edu_ele_school_val7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_7BindingSource, "ele_school_val", True))
+        Me.maininc_chi_edu_ele_school_val7.Location = New System.Drawing.Point(180, 19)
+        Me.maininc_chi_edu_ele_school_val7.Name = "maininc_chi_edu_ele_school_val7"
+        Me.maininc_chi_edu_ele_school_val7.Size = New System.Drawing.Size(58, 19)
+        Me.maininc_chi_edu_ele_school_val7.TabIndex = 14
+        '
+        'maininc_chi_edu_mid_school_val7
+        '
+        Me.maininc_chi_edu_mid_school_val7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_7BindingSource, "mid_school_val", True))
+        Me.maininc_chi_edu_mid_school_val7.Location = New System.Drawing.Point(290, 19)
+        Me.maininc_chi_edu_mid_school_val7.Name = "maininc_chi_edu_mid_school_val7"
+        Me.maininc_chi_edu_mid_school_val7.Size = New System.Drawing.Size(58, 19)
+        Me.maininc_chi_edu_mid_school_val7.TabIndex = 15
+        '
+        'maininc_chi_edu_high_school_val7
+        '
+        Me.maininc_chi_edu_high_school_val7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_7BindingSource, "high_school_val", True))
+        Me.maininc_chi_edu_high_school_val7.Location = New System.Drawing.Point(400, 19)
+        Me.maininc_chi_edu_high_school_val7.Name = "maininc_chi_edu_high_school_val7"
+        Me.maininc_chi_edu_high_school_val7.Size = New System.Drawing.Size(58, 19)
+        Me.maininc_chi_edu_high_school_val7.TabIndex = 16
+        '
+        'maininc_chi_edu_college_school_val7
+        '
+        Me.maininc_chi_edu_college_school_val7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_7BindingSource, "univ_school_val", True))
+        Me.maininc_chi_edu_college_school_val7.Location = New System.Drawing.Point(510, 19)
+        Me.maininc_chi_edu_college_school_val7.Name = "maininc_chi_edu_college_school_val7"
+        Me.maininc_chi_edu_college_school_val7.Size = New System.Drawing.Size(58, 19)
+        Me.maininc_chi_edu_college_school_val7.TabIndex = 17
+        '
+        'maininc_chi_edu_school_test_val_btn7
+        '
+        Me.maininc_chi_edu_school_test_val_btn7.Location = New System.Drawing.Point(620, 17)
+        Me.maininc_chi_edu_school_test_val_btn7.Name = "maininc_chi_edu_school_test_val_btn7"
+        Me.maininc_chi_edu_school_test_val_btn7.Size = New System.Drawing.Size(100, 23)
+        Me.maininc_chi_edu_school_test_val_btn7.TabIndex = 18
+        Me.maininc_chi_edu_school_test_val_btn7.Text = "教育費参考資料"
+        Me.maininc_chi_edu_school_test_val_btn7.UseVisualStyleBackColor = True
+        '
+        'maininc_chi_edu_school_type_panel7
+        '
+        Me.maininc_chi_edu_school_type_panel7.Controls.Add(Me.maininc_chi_edu_area_mno7)
+        Me.maininc_chi_edu_school_type_panel7.Controls.Add(Me.maininc_chi_edu_area_label7)
+        Me.maininc_chi_edu_school_type_panel7.Controls.Add(Me.maininc_chi_edu_study_mno7)
+        Me.maininc_chi_edu_school_type_panel7.Controls.Add(Me.maininc_chi_edu_colleges_label7)
+        Me.maininc_chi_edu_school_type_panel7.Controls.Add(Me.maininc_chi_edu_college_mno7)
+        Me.maininc_chi_edu_school_type_panel7.Controls.Add(Me.maininc_chi_edu_high_school_mno7)
+        Me.maininc_chi_edu_school_type_panel7.Controls.Add(Me.maininc_chi_edu_mid_school_mno7)
+        Me.maininc_chi_edu_school_type_panel7.Controls.Add(Me.maininc_chi_edu_ele_school_mno7)
+        Me.maininc_chi_edu_school_type_panel7.Controls.Add(Me.maininc_chi_edu_kind_school_mno7)
+        Me.maininc_chi_edu_school_type_panel7.Controls.Add(Me.maininc_chi_edu_school_type_label7)
+        Me.maininc_chi_edu_school_type_panel7.Controls.Add(Me.maininc_chi_edu_college_label7)
+        Me.maininc_chi_edu_school_type_panel7.Controls.Add(Me.maininc_chi_edu_high_school_label7)
+        Me.maininc_chi_edu_school_type_panel7.Controls.Add(Me.maininc_chi_edu_mid_school_label7)
+        Me.maininc_chi_edu_school_type_panel7.Controls.Add(Me.maininc_chi_edu_ele_school_label7)
+        Me.maininc_chi_edu_school_type_panel7.Controls.Add(Me.maininc_chi_edu_kind_school_label7)
+        Me.maininc_chi_edu_school_type_panel7.Location = New System.Drawing.Point(3, 26)
+        Me.maininc_chi_edu_school_type_panel7.Name = "maininc_chi_edu_school_type_panel7"
+        Me.maininc_chi_edu_school_type_panel7.Size = New System.Drawing.Size(941, 46)
+        Me.maininc_chi_edu_school_type_panel7.TabIndex = 10
+        '
+        'maininc_chi_edu_area_mno7
+        '
+        Me.maininc_chi_edu_area_mno7.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_7BindingSource, "area_mno", True))
+        Me.maininc_chi_edu_area_mno7.DataSource = Me.Areamst63BindingSource
+        Me.maininc_chi_edu_area_mno7.DisplayMember = "area_name"
+        Me.maininc_chi_edu_area_mno7.FormattingEnabled = True
+        Me.maininc_chi_edu_area_mno7.Location = New System.Drawing.Point(730, 19)
+        Me.maininc_chi_edu_area_mno7.Name = "maininc_chi_edu_area_mno7"
+        Me.maininc_chi_edu_area_mno7.Size = New System.Drawing.Size(100, 20)
+        Me.maininc_chi_edu_area_mno7.TabIndex = 0
+        '
+        'maininc_chi_edu_area_label7
+        '
+        Me.maininc_chi_edu_area_label7.AutoSize = True
+        Me.maininc_chi_edu_area_label7.Location = New System.Drawing.Point(730, 3)
+        Me.maininc_chi_edu_area_label7.Name = "maininc_chi_edu_area_label7"
+        Me.maininc_chi_edu_area_label7.Size = New System.Drawing.Size(100, 12)
+        Me.maininc_chi_edu_area_label7.TabIndex = 1
+        Me.maininc_chi_edu_area_label7.Text = "住まい"
+        '
+        'maininc_chi_edu_study_mno7
+        '
+        Me.maininc_chi_edu_study_mno7.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_7BindingSource, "study_mno", True))
+        Me.maininc_chi_edu_study_mno7.DataSource = Me.Studymst63BindingSource
+        Me.maininc_chi_edu_study_mno7.DisplayMember = "study_name"
+        Me.maininc_chi_edu_study_mno7.FormattingEnabled = True
+        Me.maininc_chi_edu_study_mno7.Location = New System.Drawing.Point(620, 19)
+        Me.maininc_chi_edu_study_mno7.Name = "maininc_chi_edu_study_mno7"
+        Me.maininc_chi_edu_study_mno7.Size = New System.Drawing.Size(100, 20)
+        Me.maininc_chi_edu_study_mno7.TabIndex = 2
+        '
+        'maininc_chi_edu_colleges_label7
+        '
+        Me.maininc_chi_edu_colleges_label7.AutoSize = True
+        Me.maininc_chi_edu_colleges_label7.Location = New System.Drawing.Point(620, 3)
+        Me.maininc_chi_edu_colleges_label7.Name = "maininc_chi_edu_colleges_label7"
+        Me.maininc_chi_edu_colleges_label7.Size = New System.Drawing.Size(100, 12)
+        Me.maininc_chi_edu_colleges_label7.TabIndex = 3
+        Me.maininc_chi_edu_colleges_label7.Text = "学部"
+        '
+        'maininc_chi_edu_college_mno7
+        '
+        Me.maininc_chi_edu_college_mno7.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_7BindingSource, "collenge_mno", True))
+        Me.maininc_chi_edu_college_mno7.DataSource = Me.Collengemst63BindingSource
+        Me.maininc_chi_edu_college_mno7.DisplayMember = "collenge_name"
+        Me.maininc_chi_edu_college_mno7.FormattingEnabled = True
+        Me.maininc_chi_edu_college_mno7.Location = New System.Drawing.Point(510, 19)
+        Me.maininc_chi_edu_college_mno7.Name = "maininc_chi_edu_college_mno7"
+        Me.maininc_chi_edu_college_mno7.Size = New System.Drawing.Size(100, 20)
+        Me.maininc_chi_edu_college_mno7.TabIndex = 4
+        '
+        'maininc_chi_edu_high_school_mno7
+        '
+        Me.maininc_chi_edu_high_school_mno7.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_7BindingSource, "high_school_mno", True))
+        Me.maininc_chi_edu_high_school_mno7.DataSource = Me.Schoolmstmi6BindingSource
+        Me.maininc_chi_edu_high_school_mno7.DisplayMember = "school_name"
+        Me.maininc_chi_edu_high_school_mno7.FormattingEnabled = True
+        Me.maininc_chi_edu_high_school_mno7.Location = New System.Drawing.Point(400, 19)
+        Me.maininc_chi_edu_high_school_mno7.Name = "maininc_chi_edu_high_school_mno7"
+        Me.maininc_chi_edu_high_school_mno7.Size = New System.Drawing.Size(100, 20)
+        Me.maininc_chi_edu_high_school_mno7.TabIndex = 5
+        '
+        'maininc_chi_edu_mid_school_mno7
+        '
+        Me.maininc_chi_edu_mid_school_mno7.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_7BindingSource, "mid_school_mno", True))
+        Me.maininc_chi_edu_mid_school_mno7.DataSource = Me.Schoolmstmi61BindingSource
+        Me.maininc_chi_edu_mid_school_mno7.DisplayMember = "school_name"
+        Me.maininc_chi_edu_mid_school_mno7.FormattingEnabled = True
+        Me.maininc_chi_edu_mid_school_mno7.Location = New System.Drawing.Point(290, 19)
+        Me.maininc_chi_edu_mid_school_mno7.Name = "maininc_chi_edu_mid_school_mno7"
+        Me.maininc_chi_edu_mid_school_mno7.Size = New System.Drawing.Size(100, 20)
+        Me.maininc_chi_edu_mid_school_mno7.TabIndex = 6
+        '
+        'maininc_chi_edu_ele_school_mno7
+        '
+        Me.maininc_chi_edu_ele_school_mno7.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_7BindingSource, "ele_school_mno", True))
+        Me.maininc_chi_edu_ele_school_mno7.DataSource = Me.Schoolmstmi62BindingSource
+        Me.maininc_chi_edu_ele_school_mno7.DisplayMember = "school_name"
+        Me.maininc_chi_edu_ele_school_mno7.FormattingEnabled = True
+        Me.maininc_chi_edu_ele_school_mno7.Location = New System.Drawing.Point(180, 19)
+        Me.maininc_chi_edu_ele_school_mno7.Name = "maininc_chi_edu_ele_school_mno7"
+        Me.maininc_chi_edu_ele_school_mno7.Size = New System.Drawing.Size(100, 20)
+        Me.maininc_chi_edu_ele_school_mno7.TabIndex = 7
+        '
+        'maininc_chi_edu_kind_school_mno7
+        '
+        Me.maininc_chi_edu_kind_school_mno7.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_7BindingSource, "kind_school_mno", True))
+        Me.maininc_chi_edu_kind_school_mno7.DataSource = Me.Schoolmstmi63BindingSource
+        Me.maininc_chi_edu_kind_school_mno7.DisplayMember = "school_name"
+        Me.maininc_chi_edu_kind_school_mno7.FormattingEnabled = True
+        Me.maininc_chi_edu_kind_school_mno7.Location = New System.Drawing.Point(70, 19)
+        Me.maininc_chi_edu_kind_school_mno7.Name = "maininc_chi_edu_kind_school_mno7"
+        Me.maininc_chi_edu_kind_school_mno7.Size = New System.Drawing.Size(100, 20)
+        Me.maininc_chi_edu_kind_school_mno7.TabIndex = 8
+        '
+        'maininc_chi_edu_school_type_label7
+        '
+        Me.maininc_chi_edu_school_type_label7.AutoSize = True
+        Me.maininc_chi_edu_school_type_label7.Location = New System.Drawing.Point(5, 24)
+        Me.maininc_chi_edu_school_type_label7.Name = "maininc_chi_edu_school_type_label7"
+        Me.maininc_chi_edu_school_type_label7.Size = New System.Drawing.Size(60, 12)
+        Me.maininc_chi_edu_school_type_label7.TabIndex = 9
+        Me.maininc_chi_edu_school_type_label7.Text = "学校種別"
+        '
+        'maininc_chi_edu_college_label7
+        '
+        Me.maininc_chi_edu_college_label7.AutoSize = True
+        Me.maininc_chi_edu_college_label7.Location = New System.Drawing.Point(510, 3)
+        Me.maininc_chi_edu_college_label7.Name = "maininc_chi_edu_college_label7"
+        Me.maininc_chi_edu_college_label7.Size = New System.Drawing.Size(100, 12)
+        Me.maininc_chi_edu_college_label7.TabIndex = 10
+        Me.maininc_chi_edu_college_label7.Text = "大学"
+        '
+        'maininc_chi_edu_high_school_label7
+        '
+        Me.maininc_chi_edu_high_school_label7.AutoSize = True
+        Me.maininc_chi_edu_high_school_label7.Location = New System.Drawing.Point(400, 3)
+        Me.maininc_chi_edu_high_school_label7.Name = "maininc_chi_edu_high_school_label7"
+        Me.maininc_chi_edu_high_school_label7.Size = New System.Drawing.Size(100, 12)
+        Me.maininc_chi_edu_high_school_label7.TabIndex = 11
+        Me.maininc_chi_edu_high_school_label7.Text = "高校"
+        '
+        'maininc_chi_edu_mid_school_label7
+        '
+        Me.maininc_chi_edu_mid_school_label7.AutoSize = True
+        Me.maininc_chi_edu_mid_school_label7.Location = New System.Drawing.Point(290, 3)
+        Me.maininc_chi_edu_mid_school_label7.Name = "maininc_chi_edu_mid_school_label7"
+        Me.maininc_chi_edu_mid_school_label7.Size = New System.Drawing.Size(100, 12)
+        Me.maininc_chi_edu_mid_school_label7.TabIndex = 12
+        Me.maininc_chi_edu_mid_school_label7.Text = "中学校"
+        '
+        'maininc_chi_edu_ele_school_label7
+        '
+        Me.maininc_chi_edu_ele_school_label7.AutoSize = True
+        Me.maininc_chi_edu_ele_school_label7.Location = New System.Drawing.Point(180, 3)
+        Me.maininc_chi_edu_ele_school_label7.Name = "maininc_chi_edu_ele_school_label7"
+        Me.maininc_chi_edu_ele_school_label7.Size = New System.Drawing.Size(100, 12)
+        Me.maininc_chi_edu_ele_school_label7.TabIndex = 13
+        Me.maininc_chi_edu_ele_school_label7.Text = "小学校"
+        '
+        'maininc_chi_edu_kind_school_label7
+        '
+        Me.maininc_chi_edu_kind_school_label7.AutoSize = True
+        Me.maininc_chi_edu_kind_school_label7.Location = New System.Drawing.Point(70, 3)
+        Me.maininc_chi_edu_kind_school_label7.Name = "maininc_chi_edu_kind_school_label7"
+        Me.maininc_chi_edu_kind_school_label7.Size = New System.Drawing.Size(100, 12)
+        Me.maininc_chi_edu_kind_school_label7.TabIndex = 14
+        Me.maininc_chi_edu_kind_school_label7.Text = "幼稚園"
+        '
+        'maininc_chi_edu_all_val_panel7
+        '
+        Me.maininc_chi_edu_all_val_panel7.Controls.Add(Me.maininc_chi_edu_all_vals_label7)
+        Me.maininc_chi_edu_all_val_panel7.Controls.Add(Me.maininc_chi_edu_all_upval_label7)
+        Me.maininc_chi_edu_all_val_panel7.Location = New System.Drawing.Point(851, 74)
+        Me.maininc_chi_edu_all_val_panel7.Name = "maininc_chi_edu_all_val_panel7"
+        Me.maininc_chi_edu_all_val_panel7.Size = New System.Drawing.Size(91, 46)
+        Me.maininc_chi_edu_all_val_panel7.TabIndex = 11
+        '
+        'maininc_chi_edu_all_vals_label7
+        '
+        Me.maininc_chi_edu_all_vals_label7.AutoSize = True
+        Me.maininc_chi_edu_all_vals_label7.Location = New System.Drawing.Point(3, 3)
+        Me.maininc_chi_edu_all_vals_label7.Name = "maininc_chi_edu_all_vals_label7"
+        Me.maininc_chi_edu_all_vals_label7.Size = New System.Drawing.Size(60, 12)
+        Me.maininc_chi_edu_all_vals_label7.TabIndex = 0
+        Me.maininc_chi_edu_all_vals_label7.Text = "合計金額"
     End Sub
 
 End Class

@@ -7,721 +7,6 @@ Partial Class Form1
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponentPart4()
         '
-        'maininc_arrd_found
-        '
-        Me.maininc_arrd_found.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Arrdfoundtbl2BindingSource, "death_arr_fund_val", True))
-        Me.maininc_arrd_found.Location = New System.Drawing.Point(183, 18)
-        Me.maininc_arrd_found.Name = "maininc_arrd_found"
-        Me.maininc_arrd_found.Size = New System.Drawing.Size(90, 19)
-        Me.maininc_arrd_found.TabIndex = 2
-        '
-        'maininc_arrd_found_end_panel
-        '
-        Me.maininc_arrd_found_end_panel.Location = New System.Drawing.Point(3, 1005)
-        Me.maininc_arrd_found_end_panel.Name = "maininc_arrd_found_end_panel"
-        Me.maininc_arrd_found_end_panel.Size = New System.Drawing.Size(969, 2)
-        Me.maininc_arrd_found_end_panel.TabIndex = 8
-        '
-        'maininc_arrd_found_c1_panel
-        '
-        Me.maininc_arrd_found_c1_panel.Controls.Add(Me.maininc_arrd_found_c1_all_group)
-        Me.maininc_arrd_found_c1_panel.Location = New System.Drawing.Point(3, 1011)
-        Me.maininc_arrd_found_c1_panel.Name = "maininc_arrd_found_c1_panel"
-        Me.maininc_arrd_found_c1_panel.Size = New System.Drawing.Size(969, 67)
-        Me.maininc_arrd_found_c1_panel.TabIndex = 9
-        '
-        'maininc_arrd_found_c1_all_group
-        '
-        Me.maininc_arrd_found_c1_all_group.Controls.Add(Me.maininc_arrd_found_c1_chk)
-        Me.maininc_arrd_found_c1_all_group.Controls.Add(Me.maininc_arrd_found_c1_combo)
-        Me.maininc_arrd_found_c1_all_group.Controls.Add(Me.maininc_arrd_found_c1_bef_label)
-        Me.maininc_arrd_found_c1_all_group.Controls.Add(Me.maininc_arrd_found_c1_bef)
-        Me.maininc_arrd_found_c1_all_group.Controls.Add(Me.maininc_arrd_found_c1_aft_label)
-        Me.maininc_arrd_found_c1_all_group.Controls.Add(Me.maininc_arrd_found_c1_aft)
-        Me.maininc_arrd_found_c1_all_group.Controls.Add(Me.maininc_arrd_found_c1_all_panel)
-        Me.maininc_arrd_found_c1_all_group.Location = New System.Drawing.Point(3, 3)
-        Me.maininc_arrd_found_c1_all_group.Name = "maininc_arrd_found_c1_all_group"
-        Me.maininc_arrd_found_c1_all_group.Size = New System.Drawing.Size(963, 57)
-        Me.maininc_arrd_found_c1_all_group.TabIndex = 0
-        Me.maininc_arrd_found_c1_all_group.TabStop = False
-        Me.maininc_arrd_found_c1_all_group.Text = " 介護にまつわる費用１ "
-        '
-        'maininc_arrd_found_c1_chk
-        '
-        Me.maininc_arrd_found_c1_chk.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Emergencypattbl2BindingSource, "arrd_found_c1_chk", True))
-        Me.maininc_arrd_found_c1_chk.AutoSize = True
-        Me.maininc_arrd_found_c1_chk.Location = New System.Drawing.Point(6, 20)
-        Me.maininc_arrd_found_c1_chk.Name = "maininc_arrd_found_c1_chk"
-        Me.maininc_arrd_found_c1_chk.Size = New System.Drawing.Size(65, 16)
-        Me.maininc_arrd_found_c1_chk.TabIndex = 0
-        Me.maininc_arrd_found_c1_chk.Text = "該当なし"
-        Me.maininc_arrd_found_c1_chk.UseVisualStyleBackColor = True
-        '
-        'maininc_arrd_found_c1_combo
-        '
-        Me.maininc_arrd_found_c1_combo.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Arrdfoundtbl2BindingSource, "care_exist1", True))
-        Me.maininc_arrd_found_c1_combo.DataSource = Me.Preparamst3BindingSource
-        Me.maininc_arrd_found_c1_combo.DisplayMember = "prepara_name"
-        Me.maininc_arrd_found_c1_combo.FormattingEnabled = True
-        Me.maininc_arrd_found_c1_combo.Location = New System.Drawing.Point(77, 18)
-        Me.maininc_arrd_found_c1_combo.Name = "maininc_arrd_found_c1_combo"
-        Me.maininc_arrd_found_c1_combo.Size = New System.Drawing.Size(100, 20)
-        Me.maininc_arrd_found_c1_combo.TabIndex = 1
-        '
-        'maininc_arrd_found_c1_bef_label
-        '
-        Me.maininc_arrd_found_c1_bef_label.AutoSize = True
-        Me.maininc_arrd_found_c1_bef_label.Location = New System.Drawing.Point(183, 22)
-        Me.maininc_arrd_found_c1_bef_label.Name = "maininc_arrd_found_c1_bef_label"
-        Me.maininc_arrd_found_c1_bef_label.Size = New System.Drawing.Size(50, 12)
-        Me.maininc_arrd_found_c1_bef_label.TabIndex = 2
-        Me.maininc_arrd_found_c1_bef_label.Text = "65歳未満"
-        '
-        'maininc_arrd_found_c1_bef
-        '
-        Me.maininc_arrd_found_c1_bef.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Arrdfoundtbl2BindingSource, "care_u65_val", True))
-        Me.maininc_arrd_found_c1_bef.Location = New System.Drawing.Point(235, 18)
-        Me.maininc_arrd_found_c1_bef.Name = "maininc_arrd_found_c1_bef"
-        Me.maininc_arrd_found_c1_bef.Size = New System.Drawing.Size(90, 19)
-        Me.maininc_arrd_found_c1_bef.TabIndex = 3
-        '
-        'maininc_arrd_found_c1_aft_label
-        '
-        Me.maininc_arrd_found_c1_aft_label.AutoSize = True
-        Me.maininc_arrd_found_c1_aft_label.Location = New System.Drawing.Point(331, 22)
-        Me.maininc_arrd_found_c1_aft_label.Name = "maininc_arrd_found_c1_aft_label"
-        Me.maininc_arrd_found_c1_aft_label.Size = New System.Drawing.Size(50, 12)
-        Me.maininc_arrd_found_c1_aft_label.TabIndex = 4
-        Me.maininc_arrd_found_c1_aft_label.Text = "65歳以上"
-        '
-        'maininc_arrd_found_c1_aft
-        '
-        Me.maininc_arrd_found_c1_aft.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Arrdfoundtbl2BindingSource, "care_o65_val", True))
-        Me.maininc_arrd_found_c1_aft.Location = New System.Drawing.Point(383, 18)
-        Me.maininc_arrd_found_c1_aft.Name = "maininc_arrd_found_c1_aft"
-        Me.maininc_arrd_found_c1_aft.Size = New System.Drawing.Size(90, 19)
-        Me.maininc_arrd_found_c1_aft.TabIndex = 5
-        '
-        'maininc_arrd_found_c1_all_panel
-        '
-        Me.maininc_arrd_found_c1_all_panel.Controls.Add(Me.maininc_arrd_found_c1_all_label)
-        Me.maininc_arrd_found_c1_all_panel.Controls.Add(Me.maininc_arrd_found_c1_all)
-        Me.maininc_arrd_found_c1_all_panel.Location = New System.Drawing.Point(479, 18)
-        Me.maininc_arrd_found_c1_all_panel.Name = "maininc_arrd_found_c1_all_panel"
-        Me.maininc_arrd_found_c1_all_panel.Size = New System.Drawing.Size(250, 29)
-        Me.maininc_arrd_found_c1_all_panel.TabIndex = 6
-        '
-        'maininc_arrd_found_c1_all_label
-        '
-        Me.maininc_arrd_found_c1_all_label.AutoSize = True
-        Me.maininc_arrd_found_c1_all_label.Location = New System.Drawing.Point(3, 7)
-        Me.maininc_arrd_found_c1_all_label.Name = "maininc_arrd_found_c1_all_label"
-        Me.maininc_arrd_found_c1_all_label.Size = New System.Drawing.Size(146, 12)
-        Me.maininc_arrd_found_c1_all_label.TabIndex = 0
-        Me.maininc_arrd_found_c1_all_label.Text = "介護にまつわる費用１合計"
-        '
-        'maininc_arrd_found_c1_all
-        '
-        Me.maininc_arrd_found_c1_all.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Arrdfoundtbl2BindingSource, "care_val1", True))
-        Me.maininc_arrd_found_c1_all.Location = New System.Drawing.Point(151, 3)
-        Me.maininc_arrd_found_c1_all.Name = "maininc_arrd_found_c1_all"
-        Me.maininc_arrd_found_c1_all.ReadOnly = True
-        Me.maininc_arrd_found_c1_all.Size = New System.Drawing.Size(90, 19)
-        Me.maininc_arrd_found_c1_all.TabIndex = 1
-        '
-        'maininc_arrd_found_c2_panel
-        '
-        Me.maininc_arrd_found_c2_panel.Controls.Add(Me.maininc_arrd_found_c2_group)
-        Me.maininc_arrd_found_c2_panel.Location = New System.Drawing.Point(3, 1082)
-        Me.maininc_arrd_found_c2_panel.Name = "maininc_arrd_found_c2_panel"
-        Me.maininc_arrd_found_c2_panel.Size = New System.Drawing.Size(969, 58)
-        Me.maininc_arrd_found_c2_panel.TabIndex = 10
-        '
-        'maininc_arrd_found_c2_group
-        '
-        Me.maininc_arrd_found_c2_group.Controls.Add(Me.maininc_arrd_found_c2_chk)
-        Me.maininc_arrd_found_c2_group.Controls.Add(Me.maininc_arrd_found_c2_combo)
-        Me.maininc_arrd_found_c2_group.Controls.Add(Me.maininc_arrd_found_c2)
-        Me.maininc_arrd_found_c2_group.Location = New System.Drawing.Point(3, 3)
-        Me.maininc_arrd_found_c2_group.Name = "maininc_arrd_found_c2_group"
-        Me.maininc_arrd_found_c2_group.Size = New System.Drawing.Size(963, 48)
-        Me.maininc_arrd_found_c2_group.TabIndex = 0
-        Me.maininc_arrd_found_c2_group.TabStop = False
-        Me.maininc_arrd_found_c2_group.Text = " 介護にまつわる費用２ "
-        '
-        'maininc_arrd_found_c2_chk
-        '
-        Me.maininc_arrd_found_c2_chk.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Emergencypattbl2BindingSource, "arrd_found_c2_chk", True))
-        Me.maininc_arrd_found_c2_chk.AutoSize = True
-        Me.maininc_arrd_found_c2_chk.Location = New System.Drawing.Point(6, 20)
-        Me.maininc_arrd_found_c2_chk.Name = "maininc_arrd_found_c2_chk"
-        Me.maininc_arrd_found_c2_chk.Size = New System.Drawing.Size(65, 16)
-        Me.maininc_arrd_found_c2_chk.TabIndex = 0
-        Me.maininc_arrd_found_c2_chk.Text = "該当なし"
-        Me.maininc_arrd_found_c2_chk.UseVisualStyleBackColor = True
-        '
-        'maininc_arrd_found_c2_combo
-        '
-        Me.maininc_arrd_found_c2_combo.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Arrdfoundtbl2BindingSource, "care_exist2", True))
-        Me.maininc_arrd_found_c2_combo.DataSource = Me.Preparamst4BindingSource
-        Me.maininc_arrd_found_c2_combo.DisplayMember = "prepara_name"
-        Me.maininc_arrd_found_c2_combo.FormattingEnabled = True
-        Me.maininc_arrd_found_c2_combo.Location = New System.Drawing.Point(77, 18)
-        Me.maininc_arrd_found_c2_combo.Name = "maininc_arrd_found_c2_combo"
-        Me.maininc_arrd_found_c2_combo.Size = New System.Drawing.Size(100, 20)
-        Me.maininc_arrd_found_c2_combo.TabIndex = 1
-        '
-        'maininc_arrd_found_c2
-        '
-        Me.maininc_arrd_found_c2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Arrdfoundtbl2BindingSource, "care_val2", True))
-        Me.maininc_arrd_found_c2.Location = New System.Drawing.Point(183, 18)
-        Me.maininc_arrd_found_c2.Name = "maininc_arrd_found_c2"
-        Me.maininc_arrd_found_c2.Size = New System.Drawing.Size(90, 19)
-        Me.maininc_arrd_found_c2.TabIndex = 2
-        '
-        'maininc_child_lifeeve_tab
-        '
-        Me.maininc_child_lifeeve_tab.Controls.Add(Me.maininc_child_lifeeve_panel)
-        Me.maininc_child_lifeeve_tab.Location = New System.Drawing.Point(4, 22)
-        Me.maininc_child_lifeeve_tab.Name = "maininc_child_lifeeve_tab"
-        Me.maininc_child_lifeeve_tab.Size = New System.Drawing.Size(1000, 474)
-        Me.maininc_child_lifeeve_tab.TabIndex = 11
-        Me.maininc_child_lifeeve_tab.Text = "本就労不能　お子様"
-        Me.maininc_child_lifeeve_tab.UseVisualStyleBackColor = True
-        '
-        'maininc_child_lifeeve_panel
-        '
-        Me.maininc_child_lifeeve_panel.Controls.Add(Me.maininc_child_edu_panel)
-        Me.maininc_child_lifeeve_panel.Controls.Add(Me.maininc_child_mar_panel)
-        Me.maininc_child_lifeeve_panel.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.maininc_child_lifeeve_panel.AutoScroll = True
-        Me.maininc_child_lifeeve_panel.Name = "maininc_child_lifeeve_panel"
-        Me.maininc_child_lifeeve_panel.TabIndex = 0
-        '
-        'maininc_child_edu_panel
-        '
-        Me.maininc_child_edu_panel.Controls.Add(Me.maininc_child_edu_group)
-        Me.maininc_child_edu_panel.Location = New System.Drawing.Point(3, 3)
-        Me.maininc_child_edu_panel.Name = "maininc_child_edu_panel"
-        Me.maininc_child_edu_panel.Size = New System.Drawing.Size(969, 1111)
-        Me.maininc_child_edu_panel.TabIndex = 0
-        '
-        'maininc_child_edu_group
-        '
-        Me.maininc_child_edu_group.Controls.Add(Me.maininc_child_edu_chk)
-        Me.maininc_child_edu_group.Controls.Add(Me.maininc_child_edu_kind_att_label)
-        Me.maininc_child_edu_group.Controls.Add(Me.maininc_chi_edu7)
-        Me.maininc_child_edu_group.Controls.Add(Me.maininc_chi_edu8)
-        Me.maininc_child_edu_group.Controls.Add(Me.maininc_chi_edu6)
-        Me.maininc_child_edu_group.Controls.Add(Me.maininc_chi_edu5)
-        Me.maininc_child_edu_group.Controls.Add(Me.maininc_chi_edu4)
-        Me.maininc_child_edu_group.Controls.Add(Me.maininc_chi_edu3)
-        Me.maininc_child_edu_group.Controls.Add(Me.maininc_chi_edu2)
-        Me.maininc_child_edu_group.Controls.Add(Me.maininc_chi_edu1)
-        Me.maininc_child_edu_group.Controls.Add(Me.maininc_child_edu_all_panel)
-        Me.maininc_child_edu_group.Location = New System.Drawing.Point(3, 3)
-        Me.maininc_child_edu_group.Name = "maininc_child_edu_group"
-        Me.maininc_child_edu_group.Size = New System.Drawing.Size(963, 1101)
-        Me.maininc_child_edu_group.TabIndex = 0
-        Me.maininc_child_edu_group.TabStop = False
-        Me.maininc_child_edu_group.Text = " お子様の教育 "
-        '
-        'maininc_child_edu_chk
-        '
-        Me.maininc_child_edu_chk.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Emergencypattbl2BindingSource, "child_edu_chk", True))
-        Me.maininc_child_edu_chk.AutoSize = True
-        Me.maininc_child_edu_chk.Location = New System.Drawing.Point(6, 20)
-        Me.maininc_child_edu_chk.Name = "maininc_child_edu_chk"
-        Me.maininc_child_edu_chk.Size = New System.Drawing.Size(65, 16)
-        Me.maininc_child_edu_chk.TabIndex = 0
-        Me.maininc_child_edu_chk.Text = "該当なし"
-        Me.maininc_child_edu_chk.UseVisualStyleBackColor = True
-        '
-        'maininc_child_edu_kind_att_label
-        '
-        Me.maininc_child_edu_kind_att_label.AutoSize = True
-        Me.maininc_child_edu_kind_att_label.Location = New System.Drawing.Point(77, 22)
-        Me.maininc_child_edu_kind_att_label.Name = "maininc_child_edu_kind_att_label"
-        Me.maininc_child_edu_kind_att_label.Size = New System.Drawing.Size(290, 12)
-        Me.maininc_child_edu_kind_att_label.TabIndex = 1
-        Me.maininc_child_edu_kind_att_label.Text = "※幼稚園から大学までの教育費を入力してください。"
-        '
-        'maininc_chi_edu7
-        '
-        Me.maininc_chi_edu7.Controls.Add(Me.maininc_chi_edu_grade_label7)
-        Me.maininc_chi_edu7.Controls.Add(Me.maininc_chi_edu_year_label7)
-        Me.maininc_chi_edu7.Controls.Add(Me.maininc_chi_edu_year_text7)
-        Me.maininc_chi_edu7.Controls.Add(Me.maininc_chi_edu_status_label7)
-        Me.maininc_chi_edu7.Controls.Add(Me.maininc_chi_edu_status_combo7)
-        Me.maininc_chi_edu7.Controls.Add(Me.maininc_chi_edu_fs_age_label7)
-        Me.maininc_chi_edu7.Controls.Add(Me.maininc_chi_edu_age_label7)
-        Me.maininc_chi_edu7.Controls.Add(Me.maininc_chi_edu_fsno_label7)
-        Me.maininc_chi_edu7.Controls.Add(Me.maininc_chi_edu_fsno_text7)
-        Me.maininc_chi_edu7.Controls.Add(Me.maininc_chi_edu_school_val_panel7)
-        Me.maininc_chi_edu7.Controls.Add(Me.maininc_chi_edu_school_type_panel7)
-        Me.maininc_chi_edu7.Controls.Add(Me.maininc_chi_edu_all_val_panel7)
-        Me.maininc_chi_edu7.Location = New System.Drawing.Point(6, 38)
-        Me.maininc_chi_edu7.Name = "maininc_chi_edu7"
-        Me.maininc_chi_edu7.Size = New System.Drawing.Size(951, 124)
-        Me.maininc_chi_edu7.TabIndex = 2
-        '
-        'maininc_chi_edu_grade_label7
-        '
-        Me.maininc_chi_edu_grade_label7.AutoSize = True
-        Me.maininc_chi_edu_grade_label7.Location = New System.Drawing.Point(413, 8)
-        Me.maininc_chi_edu_grade_label7.Name = "maininc_chi_edu_grade_label7"
-        Me.maininc_chi_edu_grade_label7.Size = New System.Drawing.Size(30, 12)
-        Me.maininc_chi_edu_grade_label7.TabIndex = 0
-        Me.maininc_chi_edu_grade_label7.Text = "年生"
-        '
-        'maininc_chi_edu_year_label7
-        '
-        Me.maininc_chi_edu_year_label7.AutoSize = True
-        Me.maininc_chi_edu_year_label7.Location = New System.Drawing.Point(351, 8)
-        Me.maininc_chi_edu_year_label7.Name = "maininc_chi_edu_year_label7"
-        Me.maininc_chi_edu_year_label7.Size = New System.Drawing.Size(30, 12)
-        Me.maininc_chi_edu_year_label7.TabIndex = 1
-        Me.maininc_chi_edu_year_label7.Text = "学年"
-        '
-        'maininc_chi_edu_year_text7
-        '
-        Me.maininc_chi_edu_year_text7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_7BindingSource, "sch_status_grade", True))
-        Me.maininc_chi_edu_year_text7.Location = New System.Drawing.Point(387, 8)
-        Me.maininc_chi_edu_year_text7.Name = "maininc_chi_edu_year_text7"
-        Me.maininc_chi_edu_year_text7.Size = New System.Drawing.Size(20, 12)
-        Me.maininc_chi_edu_year_text7.TabIndex = 2
-        '
-        'maininc_chi_edu_status_label7
-        '
-        Me.maininc_chi_edu_status_label7.AutoSize = True
-        Me.maininc_chi_edu_status_label7.Location = New System.Drawing.Point(229, 8)
-        Me.maininc_chi_edu_status_label7.Name = "maininc_chi_edu_status_label7"
-        Me.maininc_chi_edu_status_label7.Size = New System.Drawing.Size(50, 12)
-        Me.maininc_chi_edu_status_label7.TabIndex = 3
-        Me.maininc_chi_edu_status_label7.Text = "就学状況"
-        '
-        'maininc_chi_edu_status_combo7
-        '
-        Me.maininc_chi_edu_status_combo7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_7BindingSource, "sch_status_mno", True))
-        Me.maininc_chi_edu_status_combo7.Location = New System.Drawing.Point(285, 8)
-        Me.maininc_chi_edu_status_combo7.Name = "maininc_chi_edu_status_combo7"
-        Me.maininc_chi_edu_status_combo7.Size = New System.Drawing.Size(60, 12)
-        Me.maininc_chi_edu_status_combo7.TabIndex = 4
-        '
-        'maininc_chi_edu_fs_age_label7
-        '
-        Me.maininc_chi_edu_fs_age_label7.AutoSize = True
-        Me.maininc_chi_edu_fs_age_label7.Location = New System.Drawing.Point(183, 8)
-        Me.maininc_chi_edu_fs_age_label7.Name = "maininc_chi_edu_fs_age_label7"
-        Me.maininc_chi_edu_fs_age_label7.Size = New System.Drawing.Size(40, 12)
-        Me.maininc_chi_edu_fs_age_label7.TabIndex = 5
-        '
-        'maininc_chi_edu_age_label7
-        '
-        Me.maininc_chi_edu_age_label7.AutoSize = True
-        Me.maininc_chi_edu_age_label7.Location = New System.Drawing.Point(147, 8)
-        Me.maininc_chi_edu_age_label7.Name = "maininc_chi_edu_age_label7"
-        Me.maininc_chi_edu_age_label7.Size = New System.Drawing.Size(30, 12)
-        Me.maininc_chi_edu_age_label7.TabIndex = 6
-        Me.maininc_chi_edu_age_label7.Text = "年齢"
-        '
-        'maininc_chi_edu_fsno_label7
-        '
-        Me.maininc_chi_edu_fsno_label7.AutoSize = True
-        Me.maininc_chi_edu_fsno_label7.Location = New System.Drawing.Point(5, 8)
-        Me.maininc_chi_edu_fsno_label7.Name = "maininc_chi_edu_fsno_label7"
-        Me.maininc_chi_edu_fsno_label7.Size = New System.Drawing.Size(40, 12)
-        Me.maininc_chi_edu_fsno_label7.TabIndex = 7
-        Me.maininc_chi_edu_fsno_label7.Text = "お子様"
-        '
-        'maininc_chi_edu_fsno_text7
-        '
-        Me.maininc_chi_edu_fsno_text7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_7BindingSource, "child_edu_fs_no", True))
-        Me.maininc_chi_edu_fsno_text7.Location = New System.Drawing.Point(51, 8)
-        Me.maininc_chi_edu_fsno_text7.Name = "maininc_chi_edu_fsno_text7"
-        Me.maininc_chi_edu_fsno_text7.Size = New System.Drawing.Size(90, 12)
-        Me.maininc_chi_edu_fsno_text7.TabIndex = 8
-        '
-        'maininc_chi_edu_school_val_panel7
-        '
-        Me.maininc_chi_edu_school_val_panel7.Controls.Add(Me.maininc_chi_edu_kind_school_val7)
-        Me.maininc_chi_edu_school_val_panel7.Controls.Add(Me.maininc_chi_edu_colleges_val_label7)
-        Me.maininc_chi_edu_school_val_panel7.Controls.Add(Me.maininc_chi_edu_college_val_det_btn7)
-        Me.maininc_chi_edu_school_val_panel7.Controls.Add(Me.maininc_chi_edu_college_val_label7)
-        Me.maininc_chi_edu_school_val_panel7.Controls.Add(Me.maininc_chi_edu_high_val_det_btn7)
-        Me.maininc_chi_edu_school_val_panel7.Controls.Add(Me.maininc_chi_edu_high_val_label7)
-        Me.maininc_chi_edu_school_val_panel7.Controls.Add(Me.maininc_chi_edu_mid_val_det_btn7)
-        Me.maininc_chi_edu_school_val_panel7.Controls.Add(Me.maininc_chi_edu_mid_val_label7)
-        Me.maininc_chi_edu_school_val_panel7.Controls.Add(Me.maininc_chi_edu_ele_val_det_btn7)
-        Me.maininc_chi_edu_school_val_panel7.Controls.Add(Me.maininc_chi_edu_ele_val_label7)
-        Me.maininc_chi_edu_school_val_panel7.Controls.Add(Me.maininc_chi_edu_kind_val_det_btn7)
-        Me.maininc_chi_edu_school_val_panel7.Controls.Add(Me.maininc_chi_edu_kind_val_label7)
-        Me.maininc_chi_edu_school_val_panel7.Controls.Add(Me.maininc_chi_edu_school_val_label7)
-        Me.maininc_chi_edu_school_val_panel7.Controls.Add(Me.maininc_chi_edu_all_val_label7)
-        Me.maininc_chi_edu_school_val_panel7.Controls.Add(Me.maininc_chi_edu_ele_school_val7)
-        Me.maininc_chi_edu_school_val_panel7.Controls.Add(Me.maininc_chi_edu_mid_school_val7)
-        Me.maininc_chi_edu_school_val_panel7.Controls.Add(Me.maininc_chi_edu_high_school_val7)
-        Me.maininc_chi_edu_school_val_panel7.Controls.Add(Me.maininc_chi_edu_college_school_val7)
-        Me.maininc_chi_edu_school_val_panel7.Controls.Add(Me.maininc_chi_edu_school_test_val_btn7)
-        Me.maininc_chi_edu_school_val_panel7.Location = New System.Drawing.Point(3, 74)
-        Me.maininc_chi_edu_school_val_panel7.Name = "maininc_chi_edu_school_val_panel7"
-        Me.maininc_chi_edu_school_val_panel7.Size = New System.Drawing.Size(845, 46)
-        Me.maininc_chi_edu_school_val_panel7.TabIndex = 9
-        '
-        'maininc_chi_edu_kind_school_val7
-        '
-        Me.maininc_chi_edu_kind_school_val7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_7BindingSource, "kind_school_val", True))
-        Me.maininc_chi_edu_kind_school_val7.Location = New System.Drawing.Point(70, 19)
-        Me.maininc_chi_edu_kind_school_val7.Name = "maininc_chi_edu_kind_school_val7"
-        Me.maininc_chi_edu_kind_school_val7.Size = New System.Drawing.Size(58, 19)
-        Me.maininc_chi_edu_kind_school_val7.TabIndex = 0
-        '
-        'maininc_chi_edu_colleges_val_label7
-        '
-        Me.maininc_chi_edu_colleges_val_label7.AutoSize = True
-        Me.maininc_chi_edu_colleges_val_label7.Location = New System.Drawing.Point(620, 3)
-        Me.maininc_chi_edu_colleges_val_label7.Name = "maininc_chi_edu_colleges_val_label7"
-        Me.maininc_chi_edu_colleges_val_label7.Size = New System.Drawing.Size(100, 12)
-        Me.maininc_chi_edu_colleges_val_label7.TabIndex = 1
-        Me.maininc_chi_edu_colleges_val_label7.Text = "大学等"
-        '
-        'maininc_chi_edu_college_val_det_btn7
-        '
-        Me.maininc_chi_edu_college_val_det_btn7.Location = New System.Drawing.Point(570, 18)
-        Me.maininc_chi_edu_college_val_det_btn7.Name = "maininc_chi_edu_college_val_det_btn7"
-        Me.maininc_chi_edu_college_val_det_btn7.Size = New System.Drawing.Size(40, 21)
-        Me.maininc_chi_edu_college_val_det_btn7.TabIndex = 2
-        Me.maininc_chi_edu_college_val_det_btn7.Text = "詳細"
-        Me.maininc_chi_edu_college_val_det_btn7.UseVisualStyleBackColor = True
-        '
-        'maininc_chi_edu_college_val_label7
-        '
-        Me.maininc_chi_edu_college_val_label7.AutoSize = True
-        Me.maininc_chi_edu_college_val_label7.Location = New System.Drawing.Point(510, 3)
-        Me.maininc_chi_edu_college_val_label7.Name = "maininc_chi_edu_college_val_label7"
-        Me.maininc_chi_edu_college_val_label7.Size = New System.Drawing.Size(100, 12)
-        Me.maininc_chi_edu_college_val_label7.TabIndex = 3
-        Me.maininc_chi_edu_college_val_label7.Text = "大学"
-        '
-        'maininc_chi_edu_high_val_det_btn7
-        '
-        Me.maininc_chi_edu_high_val_det_btn7.Location = New System.Drawing.Point(460, 18)
-        Me.maininc_chi_edu_high_val_det_btn7.Name = "maininc_chi_edu_high_val_det_btn7"
-        Me.maininc_chi_edu_high_val_det_btn7.Size = New System.Drawing.Size(40, 21)
-        Me.maininc_chi_edu_high_val_det_btn7.TabIndex = 4
-        Me.maininc_chi_edu_high_val_det_btn7.Text = "詳細"
-        Me.maininc_chi_edu_high_val_det_btn7.UseVisualStyleBackColor = True
-        '
-        'maininc_chi_edu_high_val_label7
-        '
-        Me.maininc_chi_edu_high_val_label7.AutoSize = True
-        Me.maininc_chi_edu_high_val_label7.Location = New System.Drawing.Point(400, 3)
-        Me.maininc_chi_edu_high_val_label7.Name = "maininc_chi_edu_high_val_label7"
-        Me.maininc_chi_edu_high_val_label7.Size = New System.Drawing.Size(100, 12)
-        Me.maininc_chi_edu_high_val_label7.TabIndex = 5
-        Me.maininc_chi_edu_high_val_label7.Text = "高校"
-        '
-        'maininc_chi_edu_mid_val_det_btn7
-        '
-        Me.maininc_chi_edu_mid_val_det_btn7.Location = New System.Drawing.Point(350, 18)
-        Me.maininc_chi_edu_mid_val_det_btn7.Name = "maininc_chi_edu_mid_val_det_btn7"
-        Me.maininc_chi_edu_mid_val_det_btn7.Size = New System.Drawing.Size(40, 21)
-        Me.maininc_chi_edu_mid_val_det_btn7.TabIndex = 6
-        Me.maininc_chi_edu_mid_val_det_btn7.Text = "詳細"
-        Me.maininc_chi_edu_mid_val_det_btn7.UseVisualStyleBackColor = True
-        '
-        'maininc_chi_edu_mid_val_label7
-        '
-        Me.maininc_chi_edu_mid_val_label7.AutoSize = True
-        Me.maininc_chi_edu_mid_val_label7.Location = New System.Drawing.Point(290, 3)
-        Me.maininc_chi_edu_mid_val_label7.Name = "maininc_chi_edu_mid_val_label7"
-        Me.maininc_chi_edu_mid_val_label7.Size = New System.Drawing.Size(100, 12)
-        Me.maininc_chi_edu_mid_val_label7.TabIndex = 7
-        Me.maininc_chi_edu_mid_val_label7.Text = "中学校"
-        '
-        'maininc_chi_edu_ele_val_det_btn7
-        '
-        Me.maininc_chi_edu_ele_val_det_btn7.Location = New System.Drawing.Point(240, 18)
-        Me.maininc_chi_edu_ele_val_det_btn7.Name = "maininc_chi_edu_ele_val_det_btn7"
-        Me.maininc_chi_edu_ele_val_det_btn7.Size = New System.Drawing.Size(40, 21)
-        Me.maininc_chi_edu_ele_val_det_btn7.TabIndex = 8
-        Me.maininc_chi_edu_ele_val_det_btn7.Text = "詳細"
-        Me.maininc_chi_edu_ele_val_det_btn7.UseVisualStyleBackColor = True
-        '
-        'maininc_chi_edu_ele_val_label7
-        '
-        Me.maininc_chi_edu_ele_val_label7.AutoSize = True
-        Me.maininc_chi_edu_ele_val_label7.Location = New System.Drawing.Point(180, 3)
-        Me.maininc_chi_edu_ele_val_label7.Name = "maininc_chi_edu_ele_val_label7"
-        Me.maininc_chi_edu_ele_val_label7.Size = New System.Drawing.Size(100, 12)
-        Me.maininc_chi_edu_ele_val_label7.TabIndex = 9
-        Me.maininc_chi_edu_ele_val_label7.Text = "小学校"
-        '
-        'maininc_chi_edu_kind_val_det_btn7
-        '
-        Me.maininc_chi_edu_kind_val_det_btn7.Location = New System.Drawing.Point(130, 18)
-        Me.maininc_chi_edu_kind_val_det_btn7.Name = "maininc_chi_edu_kind_val_det_btn7"
-        Me.maininc_chi_edu_kind_val_det_btn7.Size = New System.Drawing.Size(40, 21)
-        Me.maininc_chi_edu_kind_val_det_btn7.TabIndex = 10
-        Me.maininc_chi_edu_kind_val_det_btn7.Text = "詳細"
-        Me.maininc_chi_edu_kind_val_det_btn7.UseVisualStyleBackColor = True
-        '
-        'maininc_chi_edu_kind_val_label7
-        '
-        Me.maininc_chi_edu_kind_val_label7.AutoSize = True
-        Me.maininc_chi_edu_kind_val_label7.Location = New System.Drawing.Point(70, 3)
-        Me.maininc_chi_edu_kind_val_label7.Name = "maininc_chi_edu_kind_val_label7"
-        Me.maininc_chi_edu_kind_val_label7.Size = New System.Drawing.Size(100, 12)
-        Me.maininc_chi_edu_kind_val_label7.TabIndex = 11
-        Me.maininc_chi_edu_kind_val_label7.Text = "幼稚園"
-        '
-        'maininc_chi_edu_school_val_label7
-        '
-        Me.maininc_chi_edu_school_val_label7.AutoSize = True
-        Me.maininc_chi_edu_school_val_label7.Location = New System.Drawing.Point(5, 24)
-        Me.maininc_chi_edu_school_val_label7.Name = "maininc_chi_edu_school_val_label7"
-        Me.maininc_chi_edu_school_val_label7.Size = New System.Drawing.Size(60, 12)
-        Me.maininc_chi_edu_school_val_label7.TabIndex = 12
-        Me.maininc_chi_edu_school_val_label7.Text = "教育費"
-        '
-        'maininc_chi_edu_all_val_label7
-        '
-        Me.maininc_chi_edu_all_val_label7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_7BindingSource, "all_val", True))
-        Me.maininc_chi_edu_all_val_label7.Location = New System.Drawing.Point(3, 17)
-        Me.maininc_chi_edu_all_val_label7.Name = "maininc_chi_edu_all_val_label7"
-        Me.maininc_chi_edu_all_val_label7.Size = New System.Drawing.Size(80, 12)
-        Me.maininc_chi_edu_all_val_label7.TabIndex = 13
-        '
-        'maininc_chi_edu_ele_school_val7
-        '
-        Me.maininc_chi_edu_ele_school_val7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_7BindingSource, "ele_school_val", True))
-        Me.maininc_chi_edu_ele_school_val7.Location = New System.Drawing.Point(180, 19)
-        Me.maininc_chi_edu_ele_school_val7.Name = "maininc_chi_edu_ele_school_val7"
-        Me.maininc_chi_edu_ele_school_val7.Size = New System.Drawing.Size(58, 19)
-        Me.maininc_chi_edu_ele_school_val7.TabIndex = 14
-        '
-        'maininc_chi_edu_mid_school_val7
-        '
-        Me.maininc_chi_edu_mid_school_val7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_7BindingSource, "mid_school_val", True))
-        Me.maininc_chi_edu_mid_school_val7.Location = New System.Drawing.Point(290, 19)
-        Me.maininc_chi_edu_mid_school_val7.Name = "maininc_chi_edu_mid_school_val7"
-        Me.maininc_chi_edu_mid_school_val7.Size = New System.Drawing.Size(58, 19)
-        Me.maininc_chi_edu_mid_school_val7.TabIndex = 15
-        '
-        'maininc_chi_edu_high_school_val7
-        '
-        Me.maininc_chi_edu_high_school_val7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_7BindingSource, "high_school_val", True))
-        Me.maininc_chi_edu_high_school_val7.Location = New System.Drawing.Point(400, 19)
-        Me.maininc_chi_edu_high_school_val7.Name = "maininc_chi_edu_high_school_val7"
-        Me.maininc_chi_edu_high_school_val7.Size = New System.Drawing.Size(58, 19)
-        Me.maininc_chi_edu_high_school_val7.TabIndex = 16
-        '
-        'maininc_chi_edu_college_school_val7
-        '
-        Me.maininc_chi_edu_college_school_val7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_7BindingSource, "univ_school_val", True))
-        Me.maininc_chi_edu_college_school_val7.Location = New System.Drawing.Point(510, 19)
-        Me.maininc_chi_edu_college_school_val7.Name = "maininc_chi_edu_college_school_val7"
-        Me.maininc_chi_edu_college_school_val7.Size = New System.Drawing.Size(58, 19)
-        Me.maininc_chi_edu_college_school_val7.TabIndex = 17
-        '
-        'maininc_chi_edu_school_test_val_btn7
-        '
-        Me.maininc_chi_edu_school_test_val_btn7.Location = New System.Drawing.Point(620, 17)
-        Me.maininc_chi_edu_school_test_val_btn7.Name = "maininc_chi_edu_school_test_val_btn7"
-        Me.maininc_chi_edu_school_test_val_btn7.Size = New System.Drawing.Size(100, 23)
-        Me.maininc_chi_edu_school_test_val_btn7.TabIndex = 18
-        Me.maininc_chi_edu_school_test_val_btn7.Text = "教育費参考資料"
-        Me.maininc_chi_edu_school_test_val_btn7.UseVisualStyleBackColor = True
-        '
-        'maininc_chi_edu_school_type_panel7
-        '
-        Me.maininc_chi_edu_school_type_panel7.Controls.Add(Me.maininc_chi_edu_area_mno7)
-        Me.maininc_chi_edu_school_type_panel7.Controls.Add(Me.maininc_chi_edu_area_label7)
-        Me.maininc_chi_edu_school_type_panel7.Controls.Add(Me.maininc_chi_edu_study_mno7)
-        Me.maininc_chi_edu_school_type_panel7.Controls.Add(Me.maininc_chi_edu_colleges_label7)
-        Me.maininc_chi_edu_school_type_panel7.Controls.Add(Me.maininc_chi_edu_college_mno7)
-        Me.maininc_chi_edu_school_type_panel7.Controls.Add(Me.maininc_chi_edu_high_school_mno7)
-        Me.maininc_chi_edu_school_type_panel7.Controls.Add(Me.maininc_chi_edu_mid_school_mno7)
-        Me.maininc_chi_edu_school_type_panel7.Controls.Add(Me.maininc_chi_edu_ele_school_mno7)
-        Me.maininc_chi_edu_school_type_panel7.Controls.Add(Me.maininc_chi_edu_kind_school_mno7)
-        Me.maininc_chi_edu_school_type_panel7.Controls.Add(Me.maininc_chi_edu_school_type_label7)
-        Me.maininc_chi_edu_school_type_panel7.Controls.Add(Me.maininc_chi_edu_college_label7)
-        Me.maininc_chi_edu_school_type_panel7.Controls.Add(Me.maininc_chi_edu_high_school_label7)
-        Me.maininc_chi_edu_school_type_panel7.Controls.Add(Me.maininc_chi_edu_mid_school_label7)
-        Me.maininc_chi_edu_school_type_panel7.Controls.Add(Me.maininc_chi_edu_ele_school_label7)
-        Me.maininc_chi_edu_school_type_panel7.Controls.Add(Me.maininc_chi_edu_kind_school_label7)
-        Me.maininc_chi_edu_school_type_panel7.Location = New System.Drawing.Point(3, 26)
-        Me.maininc_chi_edu_school_type_panel7.Name = "maininc_chi_edu_school_type_panel7"
-        Me.maininc_chi_edu_school_type_panel7.Size = New System.Drawing.Size(941, 46)
-        Me.maininc_chi_edu_school_type_panel7.TabIndex = 10
-        '
-        'maininc_chi_edu_area_mno7
-        '
-        Me.maininc_chi_edu_area_mno7.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_7BindingSource, "area_mno", True))
-        Me.maininc_chi_edu_area_mno7.DataSource = Me.Areamst63BindingSource
-        Me.maininc_chi_edu_area_mno7.DisplayMember = "area_name"
-        Me.maininc_chi_edu_area_mno7.FormattingEnabled = True
-        Me.maininc_chi_edu_area_mno7.Location = New System.Drawing.Point(730, 19)
-        Me.maininc_chi_edu_area_mno7.Name = "maininc_chi_edu_area_mno7"
-        Me.maininc_chi_edu_area_mno7.Size = New System.Drawing.Size(100, 20)
-        Me.maininc_chi_edu_area_mno7.TabIndex = 0
-        '
-        'maininc_chi_edu_area_label7
-        '
-        Me.maininc_chi_edu_area_label7.AutoSize = True
-        Me.maininc_chi_edu_area_label7.Location = New System.Drawing.Point(730, 3)
-        Me.maininc_chi_edu_area_label7.Name = "maininc_chi_edu_area_label7"
-        Me.maininc_chi_edu_area_label7.Size = New System.Drawing.Size(100, 12)
-        Me.maininc_chi_edu_area_label7.TabIndex = 1
-        Me.maininc_chi_edu_area_label7.Text = "住まい"
-        '
-        'maininc_chi_edu_study_mno7
-        '
-        Me.maininc_chi_edu_study_mno7.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_7BindingSource, "study_mno", True))
-        Me.maininc_chi_edu_study_mno7.DataSource = Me.Studymst63BindingSource
-        Me.maininc_chi_edu_study_mno7.DisplayMember = "study_name"
-        Me.maininc_chi_edu_study_mno7.FormattingEnabled = True
-        Me.maininc_chi_edu_study_mno7.Location = New System.Drawing.Point(620, 19)
-        Me.maininc_chi_edu_study_mno7.Name = "maininc_chi_edu_study_mno7"
-        Me.maininc_chi_edu_study_mno7.Size = New System.Drawing.Size(100, 20)
-        Me.maininc_chi_edu_study_mno7.TabIndex = 2
-        '
-        'maininc_chi_edu_colleges_label7
-        '
-        Me.maininc_chi_edu_colleges_label7.AutoSize = True
-        Me.maininc_chi_edu_colleges_label7.Location = New System.Drawing.Point(620, 3)
-        Me.maininc_chi_edu_colleges_label7.Name = "maininc_chi_edu_colleges_label7"
-        Me.maininc_chi_edu_colleges_label7.Size = New System.Drawing.Size(100, 12)
-        Me.maininc_chi_edu_colleges_label7.TabIndex = 3
-        Me.maininc_chi_edu_colleges_label7.Text = "学部"
-        '
-        'maininc_chi_edu_college_mno7
-        '
-        Me.maininc_chi_edu_college_mno7.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_7BindingSource, "collenge_mno", True))
-        Me.maininc_chi_edu_college_mno7.DataSource = Me.Collengemst63BindingSource
-        Me.maininc_chi_edu_college_mno7.DisplayMember = "collenge_name"
-        Me.maininc_chi_edu_college_mno7.FormattingEnabled = True
-        Me.maininc_chi_edu_college_mno7.Location = New System.Drawing.Point(510, 19)
-        Me.maininc_chi_edu_college_mno7.Name = "maininc_chi_edu_college_mno7"
-        Me.maininc_chi_edu_college_mno7.Size = New System.Drawing.Size(100, 20)
-        Me.maininc_chi_edu_college_mno7.TabIndex = 4
-        '
-        'maininc_chi_edu_high_school_mno7
-        '
-        Me.maininc_chi_edu_high_school_mno7.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_7BindingSource, "high_school_mno", True))
-        Me.maininc_chi_edu_high_school_mno7.DataSource = Me.Schoolmstmi6BindingSource
-        Me.maininc_chi_edu_high_school_mno7.DisplayMember = "school_name"
-        Me.maininc_chi_edu_high_school_mno7.FormattingEnabled = True
-        Me.maininc_chi_edu_high_school_mno7.Location = New System.Drawing.Point(400, 19)
-        Me.maininc_chi_edu_high_school_mno7.Name = "maininc_chi_edu_high_school_mno7"
-        Me.maininc_chi_edu_high_school_mno7.Size = New System.Drawing.Size(100, 20)
-        Me.maininc_chi_edu_high_school_mno7.TabIndex = 5
-        '
-        'maininc_chi_edu_mid_school_mno7
-        '
-        Me.maininc_chi_edu_mid_school_mno7.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_7BindingSource, "mid_school_mno", True))
-        Me.maininc_chi_edu_mid_school_mno7.DataSource = Me.Schoolmstmi61BindingSource
-        Me.maininc_chi_edu_mid_school_mno7.DisplayMember = "school_name"
-        Me.maininc_chi_edu_mid_school_mno7.FormattingEnabled = True
-        Me.maininc_chi_edu_mid_school_mno7.Location = New System.Drawing.Point(290, 19)
-        Me.maininc_chi_edu_mid_school_mno7.Name = "maininc_chi_edu_mid_school_mno7"
-        Me.maininc_chi_edu_mid_school_mno7.Size = New System.Drawing.Size(100, 20)
-        Me.maininc_chi_edu_mid_school_mno7.TabIndex = 6
-        '
-        'maininc_chi_edu_ele_school_mno7
-        '
-        Me.maininc_chi_edu_ele_school_mno7.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_7BindingSource, "ele_school_mno", True))
-        Me.maininc_chi_edu_ele_school_mno7.DataSource = Me.Schoolmstmi62BindingSource
-        Me.maininc_chi_edu_ele_school_mno7.DisplayMember = "school_name"
-        Me.maininc_chi_edu_ele_school_mno7.FormattingEnabled = True
-        Me.maininc_chi_edu_ele_school_mno7.Location = New System.Drawing.Point(180, 19)
-        Me.maininc_chi_edu_ele_school_mno7.Name = "maininc_chi_edu_ele_school_mno7"
-        Me.maininc_chi_edu_ele_school_mno7.Size = New System.Drawing.Size(100, 20)
-        Me.maininc_chi_edu_ele_school_mno7.TabIndex = 7
-        '
-        'maininc_chi_edu_kind_school_mno7
-        '
-        Me.maininc_chi_edu_kind_school_mno7.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_7BindingSource, "kind_school_mno", True))
-        Me.maininc_chi_edu_kind_school_mno7.DataSource = Me.Schoolmstmi63BindingSource
-        Me.maininc_chi_edu_kind_school_mno7.DisplayMember = "school_name"
-        Me.maininc_chi_edu_kind_school_mno7.FormattingEnabled = True
-        Me.maininc_chi_edu_kind_school_mno7.Location = New System.Drawing.Point(70, 19)
-        Me.maininc_chi_edu_kind_school_mno7.Name = "maininc_chi_edu_kind_school_mno7"
-        Me.maininc_chi_edu_kind_school_mno7.Size = New System.Drawing.Size(100, 20)
-        Me.maininc_chi_edu_kind_school_mno7.TabIndex = 8
-        '
-        'maininc_chi_edu_school_type_label7
-        '
-        Me.maininc_chi_edu_school_type_label7.AutoSize = True
-        Me.maininc_chi_edu_school_type_label7.Location = New System.Drawing.Point(5, 24)
-        Me.maininc_chi_edu_school_type_label7.Name = "maininc_chi_edu_school_type_label7"
-        Me.maininc_chi_edu_school_type_label7.Size = New System.Drawing.Size(60, 12)
-        Me.maininc_chi_edu_school_type_label7.TabIndex = 9
-        Me.maininc_chi_edu_school_type_label7.Text = "学校種別"
-        '
-        'maininc_chi_edu_college_label7
-        '
-        Me.maininc_chi_edu_college_label7.AutoSize = True
-        Me.maininc_chi_edu_college_label7.Location = New System.Drawing.Point(510, 3)
-        Me.maininc_chi_edu_college_label7.Name = "maininc_chi_edu_college_label7"
-        Me.maininc_chi_edu_college_label7.Size = New System.Drawing.Size(100, 12)
-        Me.maininc_chi_edu_college_label7.TabIndex = 10
-        Me.maininc_chi_edu_college_label7.Text = "大学"
-        '
-        'maininc_chi_edu_high_school_label7
-        '
-        Me.maininc_chi_edu_high_school_label7.AutoSize = True
-        Me.maininc_chi_edu_high_school_label7.Location = New System.Drawing.Point(400, 3)
-        Me.maininc_chi_edu_high_school_label7.Name = "maininc_chi_edu_high_school_label7"
-        Me.maininc_chi_edu_high_school_label7.Size = New System.Drawing.Size(100, 12)
-        Me.maininc_chi_edu_high_school_label7.TabIndex = 11
-        Me.maininc_chi_edu_high_school_label7.Text = "高校"
-        '
-        'maininc_chi_edu_mid_school_label7
-        '
-        Me.maininc_chi_edu_mid_school_label7.AutoSize = True
-        Me.maininc_chi_edu_mid_school_label7.Location = New System.Drawing.Point(290, 3)
-        Me.maininc_chi_edu_mid_school_label7.Name = "maininc_chi_edu_mid_school_label7"
-        Me.maininc_chi_edu_mid_school_label7.Size = New System.Drawing.Size(100, 12)
-        Me.maininc_chi_edu_mid_school_label7.TabIndex = 12
-        Me.maininc_chi_edu_mid_school_label7.Text = "中学校"
-        '
-        'maininc_chi_edu_ele_school_label7
-        '
-        Me.maininc_chi_edu_ele_school_label7.AutoSize = True
-        Me.maininc_chi_edu_ele_school_label7.Location = New System.Drawing.Point(180, 3)
-        Me.maininc_chi_edu_ele_school_label7.Name = "maininc_chi_edu_ele_school_label7"
-        Me.maininc_chi_edu_ele_school_label7.Size = New System.Drawing.Size(100, 12)
-        Me.maininc_chi_edu_ele_school_label7.TabIndex = 13
-        Me.maininc_chi_edu_ele_school_label7.Text = "小学校"
-        '
-        'maininc_chi_edu_kind_school_label7
-        '
-        Me.maininc_chi_edu_kind_school_label7.AutoSize = True
-        Me.maininc_chi_edu_kind_school_label7.Location = New System.Drawing.Point(70, 3)
-        Me.maininc_chi_edu_kind_school_label7.Name = "maininc_chi_edu_kind_school_label7"
-        Me.maininc_chi_edu_kind_school_label7.Size = New System.Drawing.Size(100, 12)
-        Me.maininc_chi_edu_kind_school_label7.TabIndex = 14
-        Me.maininc_chi_edu_kind_school_label7.Text = "幼稚園"
-        '
-        'maininc_chi_edu_all_val_panel7
-        '
-        Me.maininc_chi_edu_all_val_panel7.Controls.Add(Me.maininc_chi_edu_all_vals_label7)
-        Me.maininc_chi_edu_all_val_panel7.Controls.Add(Me.maininc_chi_edu_all_upval_label7)
-        Me.maininc_chi_edu_all_val_panel7.Location = New System.Drawing.Point(851, 74)
-        Me.maininc_chi_edu_all_val_panel7.Name = "maininc_chi_edu_all_val_panel7"
-        Me.maininc_chi_edu_all_val_panel7.Size = New System.Drawing.Size(91, 46)
-        Me.maininc_chi_edu_all_val_panel7.TabIndex = 11
-        '
-        'maininc_chi_edu_all_vals_label7
-        '
-        Me.maininc_chi_edu_all_vals_label7.AutoSize = True
-        Me.maininc_chi_edu_all_vals_label7.Location = New System.Drawing.Point(3, 3)
-        Me.maininc_chi_edu_all_vals_label7.Name = "maininc_chi_edu_all_vals_label7"
-        Me.maininc_chi_edu_all_vals_label7.Size = New System.Drawing.Size(60, 12)
-        Me.maininc_chi_edu_all_vals_label7.TabIndex = 0
-        Me.maininc_chi_edu_all_vals_label7.Text = "合計金額"
-        '
         'maininc_chi_edu_all_upval_label7
         '
         Me.maininc_chi_edu_all_upval_label7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_7BindingSource, "upall_val", True))
@@ -9002,6 +8287,1024 @@ Partial Class Form1
         Me.subinc_chi_edu_school_val_label1.Size = New System.Drawing.Size(60, 12)
         Me.subinc_chi_edu_school_val_label1.TabIndex = 17
         Me.subinc_chi_edu_school_val_label1.Text = "教育費"
+        '
+        'subinc_chi_edu_school_test_val_btn1
+        '
+        Me.subinc_chi_edu_school_test_val_btn1.Location = New System.Drawing.Point(620, 17)
+        Me.subinc_chi_edu_school_test_val_btn1.Name = "subinc_chi_edu_school_test_val_btn1"
+        Me.subinc_chi_edu_school_test_val_btn1.Size = New System.Drawing.Size(100, 23)
+        Me.subinc_chi_edu_school_test_val_btn1.TabIndex = 18
+        Me.subinc_chi_edu_school_test_val_btn1.Text = "教育費参考資料"
+        Me.subinc_chi_edu_school_test_val_btn1.UseVisualStyleBackColor = True
+        '
+        'subinc_chi_edu_school_type_panel1
+        '
+        Me.subinc_chi_edu_school_type_panel1.Controls.Add(Me.subinc_chi_edu_area_mno1)
+        Me.subinc_chi_edu_school_type_panel1.Controls.Add(Me.subinc_chi_edu_area_label1)
+        Me.subinc_chi_edu_school_type_panel1.Controls.Add(Me.subinc_chi_edu_study_mno1)
+        Me.subinc_chi_edu_school_type_panel1.Controls.Add(Me.subinc_chi_edu_colleges_label1)
+        Me.subinc_chi_edu_school_type_panel1.Controls.Add(Me.subinc_chi_edu_college_mno1)
+        Me.subinc_chi_edu_school_type_panel1.Controls.Add(Me.subinc_chi_edu_high_school_mno1)
+        Me.subinc_chi_edu_school_type_panel1.Controls.Add(Me.subinc_chi_edu_mid_school_mno1)
+        Me.subinc_chi_edu_school_type_panel1.Controls.Add(Me.subinc_chi_edu_ele_school_mno1)
+        Me.subinc_chi_edu_school_type_panel1.Controls.Add(Me.subinc_chi_edu_kind_school_mno1)
+        Me.subinc_chi_edu_school_type_panel1.Controls.Add(Me.subinc_chi_edu_school_type_label1)
+        Me.subinc_chi_edu_school_type_panel1.Controls.Add(Me.subinc_chi_edu_college_label1)
+        Me.subinc_chi_edu_school_type_panel1.Controls.Add(Me.subinc_chi_edu_high_school_label1)
+        Me.subinc_chi_edu_school_type_panel1.Controls.Add(Me.subinc_chi_edu_mid_school_label1)
+        Me.subinc_chi_edu_school_type_panel1.Controls.Add(Me.subinc_chi_edu_ele_school_label1)
+        Me.subinc_chi_edu_school_type_panel1.Controls.Add(Me.subinc_chi_edu_kind_school_label1)
+        Me.subinc_chi_edu_school_type_panel1.Location = New System.Drawing.Point(3, 26)
+        Me.subinc_chi_edu_school_type_panel1.Name = "subinc_chi_edu_school_type_panel1"
+        Me.subinc_chi_edu_school_type_panel1.Size = New System.Drawing.Size(941, 46)
+        Me.subinc_chi_edu_school_type_panel1.TabIndex = 10
+        '
+        'subinc_chi_edu_area_mno1
+        '
+        Me.subinc_chi_edu_area_mno1.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl4_1BindingSource, "area_mno", True))
+        Me.subinc_chi_edu_area_mno1.DataSource = Me.Areamst4BindingSource1
+        Me.subinc_chi_edu_area_mno1.DisplayMember = "area_name"
+        Me.subinc_chi_edu_area_mno1.FormattingEnabled = True
+        Me.subinc_chi_edu_area_mno1.Location = New System.Drawing.Point(730, 19)
+        Me.subinc_chi_edu_area_mno1.Name = "subinc_chi_edu_area_mno1"
+        Me.subinc_chi_edu_area_mno1.Size = New System.Drawing.Size(100, 20)
+        Me.subinc_chi_edu_area_mno1.TabIndex = 0
+        '
+        'subinc_chi_edu_area_label1
+        '
+        Me.subinc_chi_edu_area_label1.AutoSize = True
+        Me.subinc_chi_edu_area_label1.Location = New System.Drawing.Point(730, 3)
+        Me.subinc_chi_edu_area_label1.Name = "subinc_chi_edu_area_label1"
+        Me.subinc_chi_edu_area_label1.Size = New System.Drawing.Size(100, 12)
+        Me.subinc_chi_edu_area_label1.TabIndex = 1
+        Me.subinc_chi_edu_area_label1.Text = "住まい"
+        '
+        'subinc_chi_edu_study_mno1
+        '
+        Me.subinc_chi_edu_study_mno1.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl4_1BindingSource, "study_mno", True))
+        Me.subinc_chi_edu_study_mno1.DataSource = Me.Studymst4BindingSource1
+        Me.subinc_chi_edu_study_mno1.DisplayMember = "study_name"
+        Me.subinc_chi_edu_study_mno1.FormattingEnabled = True
+        Me.subinc_chi_edu_study_mno1.Location = New System.Drawing.Point(620, 19)
+        Me.subinc_chi_edu_study_mno1.Name = "subinc_chi_edu_study_mno1"
+        Me.subinc_chi_edu_study_mno1.Size = New System.Drawing.Size(100, 20)
+        Me.subinc_chi_edu_study_mno1.TabIndex = 2
+        '
+        'subinc_chi_edu_colleges_label1
+        '
+        Me.subinc_chi_edu_colleges_label1.AutoSize = True
+        Me.subinc_chi_edu_colleges_label1.Location = New System.Drawing.Point(620, 3)
+        Me.subinc_chi_edu_colleges_label1.Name = "subinc_chi_edu_colleges_label1"
+        Me.subinc_chi_edu_colleges_label1.Size = New System.Drawing.Size(100, 12)
+        Me.subinc_chi_edu_colleges_label1.TabIndex = 3
+        Me.subinc_chi_edu_colleges_label1.Text = "学部"
+        '
+        'subinc_chi_edu_college_mno1
+        '
+        Me.subinc_chi_edu_college_mno1.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl4_1BindingSource, "collenge_mno", True))
+        Me.subinc_chi_edu_college_mno1.DataSource = Me.Collengemst4BindingSource1
+        Me.subinc_chi_edu_college_mno1.DisplayMember = "collenge_name"
+        Me.subinc_chi_edu_college_mno1.FormattingEnabled = True
+        Me.subinc_chi_edu_college_mno1.Location = New System.Drawing.Point(510, 19)
+        Me.subinc_chi_edu_college_mno1.Name = "subinc_chi_edu_college_mno1"
+        Me.subinc_chi_edu_college_mno1.Size = New System.Drawing.Size(100, 20)
+        Me.subinc_chi_edu_college_mno1.TabIndex = 4
+        '
+        'subinc_chi_edu_high_school_mno1
+        '
+        Me.subinc_chi_edu_high_school_mno1.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl4_1BindingSource, "high_school_mno", True))
+        Me.subinc_chi_edu_high_school_mno1.DataSource = Me.SchoolmstsiBindingSource
+        Me.subinc_chi_edu_high_school_mno1.DisplayMember = "school_name"
+        Me.subinc_chi_edu_high_school_mno1.FormattingEnabled = True
+        Me.subinc_chi_edu_high_school_mno1.Location = New System.Drawing.Point(400, 19)
+        Me.subinc_chi_edu_high_school_mno1.Name = "subinc_chi_edu_high_school_mno1"
+        Me.subinc_chi_edu_high_school_mno1.Size = New System.Drawing.Size(100, 20)
+        Me.subinc_chi_edu_high_school_mno1.TabIndex = 5
+        '
+        'subinc_chi_edu_mid_school_mno1
+        '
+        Me.subinc_chi_edu_mid_school_mno1.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl4_1BindingSource, "mid_school_mno", True))
+        Me.subinc_chi_edu_mid_school_mno1.DataSource = Me.Schoolmstsi1BindingSource1
+        Me.subinc_chi_edu_mid_school_mno1.DisplayMember = "school_name"
+        Me.subinc_chi_edu_mid_school_mno1.FormattingEnabled = True
+        Me.subinc_chi_edu_mid_school_mno1.Location = New System.Drawing.Point(290, 19)
+        Me.subinc_chi_edu_mid_school_mno1.Name = "subinc_chi_edu_mid_school_mno1"
+        Me.subinc_chi_edu_mid_school_mno1.Size = New System.Drawing.Size(100, 20)
+        Me.subinc_chi_edu_mid_school_mno1.TabIndex = 6
+        '
+        'subinc_chi_edu_ele_school_mno1
+        '
+        Me.subinc_chi_edu_ele_school_mno1.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl4_1BindingSource, "ele_school_mno", True))
+        Me.subinc_chi_edu_ele_school_mno1.DataSource = Me.Schoolmstsi2BindingSource1
+        Me.subinc_chi_edu_ele_school_mno1.DisplayMember = "school_name"
+        Me.subinc_chi_edu_ele_school_mno1.FormattingEnabled = True
+        Me.subinc_chi_edu_ele_school_mno1.Location = New System.Drawing.Point(180, 19)
+        Me.subinc_chi_edu_ele_school_mno1.Name = "subinc_chi_edu_ele_school_mno1"
+        Me.subinc_chi_edu_ele_school_mno1.Size = New System.Drawing.Size(100, 20)
+        Me.subinc_chi_edu_ele_school_mno1.TabIndex = 7
+        '
+        'subinc_chi_edu_kind_school_mno1
+        '
+        Me.subinc_chi_edu_kind_school_mno1.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl4_1BindingSource, "kind_school_mno", True))
+        Me.subinc_chi_edu_kind_school_mno1.DataSource = Me.Schoolmstsi3BindingSource1
+        Me.subinc_chi_edu_kind_school_mno1.DisplayMember = "school_name"
+        Me.subinc_chi_edu_kind_school_mno1.FormattingEnabled = True
+        Me.subinc_chi_edu_kind_school_mno1.Location = New System.Drawing.Point(70, 19)
+        Me.subinc_chi_edu_kind_school_mno1.Name = "subinc_chi_edu_kind_school_mno1"
+        Me.subinc_chi_edu_kind_school_mno1.Size = New System.Drawing.Size(100, 20)
+        Me.subinc_chi_edu_kind_school_mno1.TabIndex = 8
+        '
+        'subinc_chi_edu_school_type_label1
+        '
+        Me.subinc_chi_edu_school_type_label1.AutoSize = True
+        Me.subinc_chi_edu_school_type_label1.Location = New System.Drawing.Point(5, 24)
+        Me.subinc_chi_edu_school_type_label1.Name = "subinc_chi_edu_school_type_label1"
+        Me.subinc_chi_edu_school_type_label1.Size = New System.Drawing.Size(60, 12)
+        Me.subinc_chi_edu_school_type_label1.TabIndex = 9
+        Me.subinc_chi_edu_school_type_label1.Text = "学校種別"
+        '
+        'subinc_chi_edu_college_label1
+        '
+        Me.subinc_chi_edu_college_label1.AutoSize = True
+        Me.subinc_chi_edu_college_label1.Location = New System.Drawing.Point(510, 3)
+        Me.subinc_chi_edu_college_label1.Name = "subinc_chi_edu_college_label1"
+        Me.subinc_chi_edu_college_label1.Size = New System.Drawing.Size(100, 12)
+        Me.subinc_chi_edu_college_label1.TabIndex = 10
+        Me.subinc_chi_edu_college_label1.Text = "大学"
+        '
+        'subinc_chi_edu_high_school_label1
+        '
+        Me.subinc_chi_edu_high_school_label1.AutoSize = True
+        Me.subinc_chi_edu_high_school_label1.Location = New System.Drawing.Point(400, 3)
+        Me.subinc_chi_edu_high_school_label1.Name = "subinc_chi_edu_high_school_label1"
+        Me.subinc_chi_edu_high_school_label1.Size = New System.Drawing.Size(100, 12)
+        Me.subinc_chi_edu_high_school_label1.TabIndex = 11
+        Me.subinc_chi_edu_high_school_label1.Text = "高校"
+        '
+        'subinc_chi_edu_mid_school_label1
+        '
+        Me.subinc_chi_edu_mid_school_label1.AutoSize = True
+        Me.subinc_chi_edu_mid_school_label1.Location = New System.Drawing.Point(290, 3)
+        Me.subinc_chi_edu_mid_school_label1.Name = "subinc_chi_edu_mid_school_label1"
+        Me.subinc_chi_edu_mid_school_label1.Size = New System.Drawing.Size(100, 12)
+        Me.subinc_chi_edu_mid_school_label1.TabIndex = 12
+        Me.subinc_chi_edu_mid_school_label1.Text = "中学校"
+        '
+        'subinc_chi_edu_ele_school_label1
+        '
+        Me.subinc_chi_edu_ele_school_label1.AutoSize = True
+        Me.subinc_chi_edu_ele_school_label1.Location = New System.Drawing.Point(180, 3)
+        Me.subinc_chi_edu_ele_school_label1.Name = "subinc_chi_edu_ele_school_label1"
+        Me.subinc_chi_edu_ele_school_label1.Size = New System.Drawing.Size(100, 12)
+        Me.subinc_chi_edu_ele_school_label1.TabIndex = 13
+        Me.subinc_chi_edu_ele_school_label1.Text = "小学校"
+        '
+        'subinc_chi_edu_kind_school_label1
+        '
+        Me.subinc_chi_edu_kind_school_label1.AutoSize = True
+        Me.subinc_chi_edu_kind_school_label1.Location = New System.Drawing.Point(70, 3)
+        Me.subinc_chi_edu_kind_school_label1.Name = "subinc_chi_edu_kind_school_label1"
+        Me.subinc_chi_edu_kind_school_label1.Size = New System.Drawing.Size(100, 12)
+        Me.subinc_chi_edu_kind_school_label1.TabIndex = 14
+        Me.subinc_chi_edu_kind_school_label1.Text = "幼稚園"
+        '
+        'subinc_chi_edu_all_val_panel1
+        '
+        Me.subinc_chi_edu_all_val_panel1.Controls.Add(Me.subinc_chi_edu_all_upval_label1)
+        Me.subinc_chi_edu_all_val_panel1.Controls.Add(Me.subinc_chi_edu_all_vals_label1)
+        Me.subinc_chi_edu_all_val_panel1.Location = New System.Drawing.Point(851, 74)
+        Me.subinc_chi_edu_all_val_panel1.Name = "subinc_chi_edu_all_val_panel1"
+        Me.subinc_chi_edu_all_val_panel1.Size = New System.Drawing.Size(91, 46)
+        Me.subinc_chi_edu_all_val_panel1.TabIndex = 11
+        '
+        'subinc_chi_edu_all_upval_label1
+        '
+        Me.subinc_chi_edu_all_upval_label1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_1BindingSource, "upall_val", True))
+        Me.subinc_chi_edu_all_upval_label1.Location = New System.Drawing.Point(3, 30)
+        Me.subinc_chi_edu_all_upval_label1.Name = "subinc_chi_edu_all_upval_label1"
+        Me.subinc_chi_edu_all_upval_label1.Size = New System.Drawing.Size(80, 12)
+        Me.subinc_chi_edu_all_upval_label1.TabIndex = 0
+        '
+        'subinc_chi_edu_all_vals_label1
+        '
+        Me.subinc_chi_edu_all_vals_label1.AutoSize = True
+        Me.subinc_chi_edu_all_vals_label1.Location = New System.Drawing.Point(3, 3)
+        Me.subinc_chi_edu_all_vals_label1.Name = "subinc_chi_edu_all_vals_label1"
+        Me.subinc_chi_edu_all_vals_label1.Size = New System.Drawing.Size(60, 12)
+        Me.subinc_chi_edu_all_vals_label1.TabIndex = 1
+        Me.subinc_chi_edu_all_vals_label1.Text = "合計金額"
+        '
+        'subinc_child_edu_all_panel
+        '
+        Me.subinc_child_edu_all_panel.Controls.Add(Me.subinc_child_edu_all_label)
+        Me.subinc_child_edu_all_panel.Controls.Add(Me.subinc_child_edu_all_text)
+        Me.subinc_child_edu_all_panel.Location = New System.Drawing.Point(6, 1062)
+        Me.subinc_child_edu_all_panel.Name = "subinc_child_edu_all_panel"
+        Me.subinc_child_edu_all_panel.Size = New System.Drawing.Size(202, 29)
+        Me.subinc_child_edu_all_panel.TabIndex = 10
+        '
+        'subinc_child_edu_all_label
+        '
+        Me.subinc_child_edu_all_label.AutoSize = True
+        Me.subinc_child_edu_all_label.Location = New System.Drawing.Point(3, 7)
+        Me.subinc_child_edu_all_label.Name = "subinc_child_edu_all_label"
+        Me.subinc_child_edu_all_label.Size = New System.Drawing.Size(98, 12)
+        Me.subinc_child_edu_all_label.TabIndex = 0
+        Me.subinc_child_edu_all_label.Text = "お子様の教育合計"
+        '
+        'subinc_child_edu_all_text
+        '
+        Me.subinc_child_edu_all_text.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Emergencypattbl3BindingSource, "education_all", True))
+        Me.subinc_child_edu_all_text.Location = New System.Drawing.Point(103, 3)
+        Me.subinc_child_edu_all_text.Name = "subinc_child_edu_all_text"
+        Me.subinc_child_edu_all_text.ReadOnly = True
+        Me.subinc_child_edu_all_text.Size = New System.Drawing.Size(90, 19)
+        Me.subinc_child_edu_all_text.TabIndex = 1
+        '
+        'subinc_child_mar_panel
+        '
+        Me.subinc_child_mar_panel.Controls.Add(Me.subinc_child_mar_group)
+        Me.subinc_child_mar_panel.Location = New System.Drawing.Point(3, 1118)
+        Me.subinc_child_mar_panel.Name = "subinc_child_mar_panel"
+        Me.subinc_child_mar_panel.Size = New System.Drawing.Size(969, 221)
+        Me.subinc_child_mar_panel.TabIndex = 1
+        '
+        'subinc_child_mar_group
+        '
+        Me.subinc_child_mar_group.Controls.Add(Me.subinc_child_mar_chk)
+        Me.subinc_child_mar_group.Controls.Add(Me.subinc_child_mar_datalist)
+        Me.subinc_child_mar_group.Controls.Add(Me.subinc_child_mar_all_panel)
+        Me.subinc_child_mar_group.Location = New System.Drawing.Point(3, 3)
+        Me.subinc_child_mar_group.Name = "subinc_child_mar_group"
+        Me.subinc_child_mar_group.Size = New System.Drawing.Size(963, 211)
+        Me.subinc_child_mar_group.TabIndex = 0
+        Me.subinc_child_mar_group.TabStop = False
+        Me.subinc_child_mar_group.Text = " お子様への援助 "
+        '
+        'subinc_child_mar_chk
+        '
+        Me.subinc_child_mar_chk.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Emergencypattbl3BindingSource, "child_mar_chk", True))
+        Me.subinc_child_mar_chk.AutoSize = True
+        Me.subinc_child_mar_chk.Location = New System.Drawing.Point(6, 20)
+        Me.subinc_child_mar_chk.Name = "subinc_child_mar_chk"
+        Me.subinc_child_mar_chk.Size = New System.Drawing.Size(65, 16)
+        Me.subinc_child_mar_chk.TabIndex = 0
+        Me.subinc_child_mar_chk.Text = "該当なし"
+        Me.subinc_child_mar_chk.UseVisualStyleBackColor = True
+        '
+        'subinc_child_mar_datalist
+        '
+        Me.subinc_child_mar_datalist.AllowUserToResizeRows = False
+        Me.subinc_child_mar_datalist.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.subinc_child_mar_datalist.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.subincchildmar_fsno_colum, Me.subincchildmar_hopeaidage_colum, Me.DataGridViewTextBoxColumn45, Me.subincchildmar_hopeaidval_colum, Me.IdDataGridViewTextBoxColumn43, Me.subincchildmar_family_no_colum, Me.subincchildmar_fami_pat_no_colum, Me.ChildmarnoDataGridViewTextBoxColumn4, Me.subincchildmar_emergency_pat_no_colum})
+        Me.subinc_child_mar_datalist.DataSource = Me.Emechimartbl3BindingSource
+        Me.subinc_child_mar_datalist.Location = New System.Drawing.Point(6, 38)
+        Me.subinc_child_mar_datalist.Name = "subinc_child_mar_datalist"
+        Me.subinc_child_mar_datalist.RowTemplate.Height = 21
+        Me.subinc_child_mar_datalist.Size = New System.Drawing.Size(951, 130)
+        Me.subinc_child_mar_datalist.TabIndex = 1
+        '
+        'subincchildmar_fsno_colum
+        '
+        Me.subincchildmar_fsno_colum.DataSource = Me.FamstrutblchiBindingSource
+        Me.subincchildmar_fsno_colum.DataPropertyName = "child_mar_fs_no"
+        Me.subincchildmar_fsno_colum.DisplayMember = "fam_name"
+        Me.subincchildmar_fsno_colum.HeaderText = "お子様"
+        Me.subincchildmar_fsno_colum.Name = "subincchildmar_fsno_colum"
+        Me.subincchildmar_fsno_colum.ValueMember = "fam_name"
+        Me.subincchildmar_fsno_colum.Width = 60
+        '
+        'subincchildmar_hopeaidage_colum
+        '
+        Me.subincchildmar_hopeaidage_colum.DataPropertyName = "hope_aid_age"
+        Me.subincchildmar_hopeaidage_colum.HeaderText = "援助年齢"
+        Me.subincchildmar_hopeaidage_colum.Name = "subincchildmar_hopeaidage_colum"
+        Me.subincchildmar_hopeaidage_colum.Width = 66
+        '
+        'DataGridViewTextBoxColumn45
+        '
+        Me.DataGridViewTextBoxColumn45.DataPropertyName = "hope_aid_year"
+        Me.DataGridViewTextBoxColumn45.HeaderText = "援助年"
+        Me.DataGridViewTextBoxColumn45.Name = "DataGridViewTextBoxColumn45"
+        Me.DataGridViewTextBoxColumn45.Width = 60
+        '
+        'subincchildmar_hopeaidval_colum
+        '
+        Me.subincchildmar_hopeaidval_colum.DataPropertyName = "hope_aid_val"
+        Me.subincchildmar_hopeaidval_colum.HeaderText = "援助額"
+        Me.subincchildmar_hopeaidval_colum.Name = "subincchildmar_hopeaidval_colum"
+        Me.subincchildmar_hopeaidval_colum.Width = 60
+        '
+        'IdDataGridViewTextBoxColumn43
+        '
+        Me.IdDataGridViewTextBoxColumn43.DataPropertyName = "id"
+        Me.IdDataGridViewTextBoxColumn43.HeaderText = "id"
+        Me.IdDataGridViewTextBoxColumn43.Name = "IdDataGridViewTextBoxColumn43"
+        Me.IdDataGridViewTextBoxColumn43.Visible = False
+        '
+        'subincchildmar_family_no_colum
+        '
+        Me.subincchildmar_family_no_colum.DataPropertyName = "family_no"
+        Me.subincchildmar_family_no_colum.HeaderText = "family_no"
+        Me.subincchildmar_family_no_colum.Name = "subincchildmar_family_no_colum"
+        Me.subincchildmar_family_no_colum.Visible = False
+        '
+        'subincchildmar_fami_pat_no_colum
+        '
+        Me.subincchildmar_fami_pat_no_colum.DataPropertyName = "fami_pat_no"
+        Me.subincchildmar_fami_pat_no_colum.HeaderText = "fami_pat_no"
+        Me.subincchildmar_fami_pat_no_colum.Name = "subincchildmar_fami_pat_no_colum"
+        Me.subincchildmar_fami_pat_no_colum.Visible = False
+        '
+        'ChildmarnoDataGridViewTextBoxColumn4
+        '
+        Me.ChildmarnoDataGridViewTextBoxColumn4.DataPropertyName = "child_mar_no"
+        Me.ChildmarnoDataGridViewTextBoxColumn4.HeaderText = "child_mar_no"
+        Me.ChildmarnoDataGridViewTextBoxColumn4.Name = "ChildmarnoDataGridViewTextBoxColumn4"
+        Me.ChildmarnoDataGridViewTextBoxColumn4.Visible = False
+        '
+        'subincchildmar_emergency_pat_no_colum
+        '
+        Me.subincchildmar_emergency_pat_no_colum.DataPropertyName = "emergency_pat_no"
+        Me.subincchildmar_emergency_pat_no_colum.HeaderText = "emergency_pat_no"
+        Me.subincchildmar_emergency_pat_no_colum.Name = "subincchildmar_emergency_pat_no_colum"
+        Me.subincchildmar_emergency_pat_no_colum.Visible = False
+        '
+        'subinc_child_mar_all_panel
+        '
+        Me.subinc_child_mar_all_panel.Controls.Add(Me.subinc_child_mar_all_label)
+        Me.subinc_child_mar_all_panel.Controls.Add(Me.subinc_child_mar_all)
+        Me.subinc_child_mar_all_panel.Location = New System.Drawing.Point(6, 172)
+        Me.subinc_child_mar_all_panel.Name = "subinc_child_mar_all_panel"
+        Me.subinc_child_mar_all_panel.Size = New System.Drawing.Size(214, 29)
+        Me.subinc_child_mar_all_panel.TabIndex = 2
+        '
+        'subinc_child_mar_all_label
+        '
+        Me.subinc_child_mar_all_label.AutoSize = True
+        Me.subinc_child_mar_all_label.Location = New System.Drawing.Point(3, 7)
+        Me.subinc_child_mar_all_label.Name = "subinc_child_mar_all_label"
+        Me.subinc_child_mar_all_label.Size = New System.Drawing.Size(110, 12)
+        Me.subinc_child_mar_all_label.TabIndex = 0
+        Me.subinc_child_mar_all_label.Text = "お子様への援助合計"
+        '
+        'subinc_child_mar_all
+        '
+        Me.subinc_child_mar_all.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Emergencypattbl3BindingSource, "help_all", True))
+        Me.subinc_child_mar_all.Location = New System.Drawing.Point(115, 3)
+        Me.subinc_child_mar_all.Name = "subinc_child_mar_all"
+        Me.subinc_child_mar_all.ReadOnly = True
+        Me.subinc_child_mar_all.Size = New System.Drawing.Size(90, 19)
+        Me.subinc_child_mar_all.TabIndex = 1
+        '
+        'emergency_tab
+        '
+        Me.emergency_tab.Controls.Add(Me.surpen_fai_group)
+        Me.emergency_tab.Controls.Add(Me.surpen_fai_end_panel)
+        Me.emergency_tab.Controls.Add(Me.bus_bene_group)
+        Me.emergency_tab.Controls.Add(Me.eme_loan_group)
+        Me.emergency_tab.Controls.Add(Me.eme_loan_end_panel)
+        Me.emergency_tab.Controls.Add(Me.eme_life_ins_group)
+        Me.emergency_tab.Controls.Add(Me.eme_damage_ins_group)
+        Me.emergency_tab.Controls.Add(Me.eme_damege_ins_end_panel)
+        Me.emergency_tab.Controls.Add(Me.eme_ins_all_panel)
+        Me.emergency_tab.Controls.Add(Me.eme_re_interd_panel)
+        Me.emergency_tab.Controls.Add(Me.eme_tmp_income_panel)
+        Me.emergency_tab.Controls.Add(Me.eme_tmp_income_end_panel)
+        Me.emergency_tab.Controls.Add(Me.eme_ano_income_panel)
+        Me.emergency_tab.Controls.Add(Me.eme_ano_income_end_panel)
+        Me.emergency_tab.Controls.Add(Me.eme_soc_ins_panel)
+        Me.emergency_tab.Controls.Add(Me.eme_tax_panel)
+        Me.emergency_tab.Controls.Add(Me.eme_tax_end_panel)
+        Me.emergency_tab.Controls.Add(Me.eme_income_all_panel)
+        Me.emergency_tab.AutoScroll = True
+        Me.emergency_tab.Location = New System.Drawing.Point(4, 22)
+        Me.emergency_tab.Name = "emergency_tab"
+        Me.emergency_tab.Size = New System.Drawing.Size(1000, 474)
+        Me.emergency_tab.TabIndex = 14
+        Me.emergency_tab.Text = "もしもの時"
+        Me.emergency_tab.UseVisualStyleBackColor = True
+        '
+        'surpen_fai_group
+        '
+        Me.surpen_fai_group.Controls.Add(Me.surpen_fai_chk)
+        Me.surpen_fai_group.Controls.Add(Me.retirement1_btn)
+        Me.surpen_fai_group.Controls.Add(Me.retirement2_btn)
+        Me.surpen_fai_group.Controls.Add(Me.surpen_fai_datalist2)
+        Me.surpen_fai_group.Controls.Add(Me.surpen_fai_datalist1)
+        Me.surpen_fai_group.Location = New System.Drawing.Point(3, 3)
+        Me.surpen_fai_group.Name = "surpen_fai_group"
+        Me.surpen_fai_group.Size = New System.Drawing.Size(975, 319)
+        Me.surpen_fai_group.TabIndex = 0
+        Me.surpen_fai_group.TabStop = False
+        Me.surpen_fai_group.Text = " 障害＆遺族厚生年金計算用 "
+        '
+        'surpen_fai_chk
+        '
+        Me.surpen_fai_chk.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Fampattblf1BindingSource, "surpen_fai_chk", True))
+        Me.surpen_fai_chk.AutoSize = True
+        Me.surpen_fai_chk.Location = New System.Drawing.Point(6, 20)
+        Me.surpen_fai_chk.Name = "surpen_fai_chk"
+        Me.surpen_fai_chk.Size = New System.Drawing.Size(65, 16)
+        Me.surpen_fai_chk.TabIndex = 0
+        Me.surpen_fai_chk.Text = "該当なし"
+        Me.surpen_fai_chk.UseVisualStyleBackColor = True
+        '
+        'retirement1_btn
+        '
+        Me.retirement1_btn.Location = New System.Drawing.Point(77, 18)
+        Me.retirement1_btn.Name = "retirement1_btn"
+        Me.retirement1_btn.Size = New System.Drawing.Size(110, 23)
+        Me.retirement1_btn.TabIndex = 1
+        Me.retirement1_btn.Text = "年金計算（本人）"
+        Me.retirement1_btn.UseVisualStyleBackColor = True
+        '
+        'retirement2_btn
+        '
+        Me.retirement2_btn.Location = New System.Drawing.Point(193, 18)
+        Me.retirement2_btn.Name = "retirement2_btn"
+        Me.retirement2_btn.Size = New System.Drawing.Size(122, 23)
+        Me.retirement2_btn.TabIndex = 2
+        Me.retirement2_btn.Text = "年金計算（配偶者）"
+        Me.retirement2_btn.UseVisualStyleBackColor = True
+        '
+        'surpen_fai_datalist2
+        '
+        Me.surpen_fai_datalist2.AllowUserToResizeRows = False
+        Me.surpen_fai_datalist2.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.surpen_fai_datalist2.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.surpenfai_fsno_colum2, Me.surpenfai_monaveearn_colum2, Me.surpenfai_inspensionage_colum2, Me.DataGridViewTextBoxColumn13, Me.DataGridViewTextBoxColumn14, Me.surpenfai_taxable_colum2, Me.DataGridViewTextBoxColumn29, Me.surpenfai_family_no_colum2, Me.surpenfai_fami_pat_no_colum2, Me.surpenfai_surpen_fai_no_colum2})
+        Me.surpen_fai_datalist2.DataSource = Me.Surpenfaitbl1BindingSource
+        Me.surpen_fai_datalist2.Location = New System.Drawing.Point(6, 45)
+        Me.surpen_fai_datalist2.Name = "surpen_fai_datalist2"
+        Me.surpen_fai_datalist2.RowTemplate.Height = 21
+        Me.surpen_fai_datalist2.Size = New System.Drawing.Size(963, 130)
+        Me.surpen_fai_datalist2.TabIndex = 3
+        '
+        'surpenfai_fsno_colum2
+        '
+        Me.surpenfai_fsno_colum2.DataPropertyName = "surpen_fai_fs_no"
+        Me.surpenfai_fsno_colum2.HeaderText = "対象者"
+        Me.surpenfai_fsno_colum2.Name = "surpenfai_fsno_colum2"
+        Me.surpenfai_fsno_colum2.Width = 60
+        '
+        'surpenfai_monaveearn_colum2
+        '
+        Me.surpenfai_monaveearn_colum2.DataPropertyName = "mon_ave_earn"
+        Me.surpenfai_monaveearn_colum2.HeaderText = "平均標準報酬月額"
+        Me.surpenfai_monaveearn_colum2.Name = "surpenfai_monaveearn_colum2"
+        Me.surpenfai_monaveearn_colum2.Width = 110
+        '
+        'surpenfai_inspensionage_colum2
+        '
+        Me.surpenfai_inspensionage_colum2.DataPropertyName = "ins_pension_age"
+        Me.surpenfai_inspensionage_colum2.HeaderText = "被保険者期間"
+        Me.surpenfai_inspensionage_colum2.Name = "surpenfai_inspensionage_colum2"
+        Me.surpenfai_inspensionage_colum2.Width = 90
+        '
+        'DataGridViewTextBoxColumn13
+        '
+        Me.DataGridViewTextBoxColumn13.DataPropertyName = "mon_ave_earn2"
+        Me.DataGridViewTextBoxColumn13.HeaderText = "平均標準報酬額"
+        Me.DataGridViewTextBoxColumn13.Name = "DataGridViewTextBoxColumn13"
+        Me.DataGridViewTextBoxColumn13.Width = 102
+        '
+        'DataGridViewTextBoxColumn14
+        '
+        Me.DataGridViewTextBoxColumn14.DataPropertyName = "ins_pension_age2"
+        Me.DataGridViewTextBoxColumn14.HeaderText = "被保険者期間2"
+        Me.DataGridViewTextBoxColumn14.Name = "DataGridViewTextBoxColumn14"
+        Me.DataGridViewTextBoxColumn14.Width = 96
+        '
+        'surpenfai_taxable_colum2
+        '
+        Me.surpenfai_taxable_colum2.DataSource = Me.YesnomstBindingSource
+        Me.surpenfai_taxable_colum2.DataPropertyName = "taxable"
+        Me.surpenfai_taxable_colum2.DisplayMember = "yesno"
+        Me.surpenfai_taxable_colum2.HeaderText = "課税"
+        Me.surpenfai_taxable_colum2.Name = "surpenfai_taxable_colum2"
+        Me.surpenfai_taxable_colum2.ValueMember = "yesno"
+        Me.surpenfai_taxable_colum2.Width = 60
+        '
+        'DataGridViewTextBoxColumn29
+        '
+        Me.DataGridViewTextBoxColumn29.DataPropertyName = "slide_rate"
+        Me.DataGridViewTextBoxColumn29.HeaderText = "スライド率"
+        Me.DataGridViewTextBoxColumn29.Name = "DataGridViewTextBoxColumn29"
+        Me.DataGridViewTextBoxColumn29.Width = 78
+        '
+        'surpenfai_family_no_colum2
+        '
+        Me.surpenfai_family_no_colum2.DataPropertyName = "family_no"
+        Me.surpenfai_family_no_colum2.HeaderText = "family_no"
+        Me.surpenfai_family_no_colum2.Name = "surpenfai_family_no_colum2"
+        Me.surpenfai_family_no_colum2.Visible = False
+        '
+        'surpenfai_fami_pat_no_colum2
+        '
+        Me.surpenfai_fami_pat_no_colum2.DataPropertyName = "fami_pat_no"
+        Me.surpenfai_fami_pat_no_colum2.HeaderText = "fami_pat_no"
+        Me.surpenfai_fami_pat_no_colum2.Name = "surpenfai_fami_pat_no_colum2"
+        Me.surpenfai_fami_pat_no_colum2.Visible = False
+        '
+        'surpenfai_surpen_fai_no_colum2
+        '
+        Me.surpenfai_surpen_fai_no_colum2.DataPropertyName = "surpen_fai_no"
+        Me.surpenfai_surpen_fai_no_colum2.HeaderText = "surpen_fai_no"
+        Me.surpenfai_surpen_fai_no_colum2.Name = "surpenfai_surpen_fai_no_colum2"
+        Me.surpenfai_surpen_fai_no_colum2.Visible = False
+        '
+        'surpen_fai_datalist1
+        '
+        Me.surpen_fai_datalist1.AllowUserToResizeRows = False
+        Me.surpen_fai_datalist1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.surpen_fai_datalist1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.surpenfai_fsno_colum1, Me.surpenfai_monaveearn_colum1, Me.surpenfai_inspension_colum1, Me.mon_ave_earn2, Me.ins_pension_age2, Me.surpenfai_taxable_colum1, Me.DataGridViewTextBoxColumn28, Me.surpenfai_family_no_colum1, Me.surpenfai_fami_pat_no_colum1, Me.surpenfai_surpen_fai_no_colum1})
+        Me.surpen_fai_datalist1.DataSource = Me.SurpenfaitblBindingSource
+        Me.surpen_fai_datalist1.Location = New System.Drawing.Point(6, 179)
+        Me.surpen_fai_datalist1.Name = "surpen_fai_datalist1"
+        Me.surpen_fai_datalist1.RowTemplate.Height = 21
+        Me.surpen_fai_datalist1.Size = New System.Drawing.Size(963, 130)
+        Me.surpen_fai_datalist1.TabIndex = 4
+        '
+        'surpenfai_fsno_colum1
+        '
+        Me.surpenfai_fsno_colum1.DataPropertyName = "surpen_fai_fs_no"
+        Me.surpenfai_fsno_colum1.HeaderText = "対象者"
+        Me.surpenfai_fsno_colum1.Name = "surpenfai_fsno_colum1"
+        Me.surpenfai_fsno_colum1.Width = 60
+        '
+        'surpenfai_monaveearn_colum1
+        '
+        Me.surpenfai_monaveearn_colum1.DataPropertyName = "mon_ave_earn"
+        Me.surpenfai_monaveearn_colum1.HeaderText = "平均標準報酬月額"
+        Me.surpenfai_monaveearn_colum1.Name = "surpenfai_monaveearn_colum1"
+        Me.surpenfai_monaveearn_colum1.Width = 110
+        '
+        'surpenfai_inspension_colum1
+        '
+        Me.surpenfai_inspension_colum1.DataPropertyName = "ins_pension_age"
+        Me.surpenfai_inspension_colum1.HeaderText = "被保険者期間"
+        Me.surpenfai_inspension_colum1.Name = "surpenfai_inspension_colum1"
+        Me.surpenfai_inspension_colum1.Width = 90
+        '
+        'mon_ave_earn2
+        '
+        Me.mon_ave_earn2.DataPropertyName = "mon_ave_earn2"
+        Me.mon_ave_earn2.HeaderText = "平均標準報酬額"
+        Me.mon_ave_earn2.Name = "mon_ave_earn2"
+        Me.mon_ave_earn2.Width = 102
+        '
+        'ins_pension_age2
+        '
+        Me.ins_pension_age2.DataPropertyName = "ins_pension_age2"
+        Me.ins_pension_age2.HeaderText = "被保険者期間2"
+        Me.ins_pension_age2.Name = "ins_pension_age2"
+        Me.ins_pension_age2.Width = 96
+        '
+        'surpenfai_taxable_colum1
+        '
+        Me.surpenfai_taxable_colum1.DataSource = Me.YesnomstBindingSource
+        Me.surpenfai_taxable_colum1.DataPropertyName = "taxable"
+        Me.surpenfai_taxable_colum1.DisplayMember = "yesno"
+        Me.surpenfai_taxable_colum1.HeaderText = "課税"
+        Me.surpenfai_taxable_colum1.Name = "surpenfai_taxable_colum1"
+        Me.surpenfai_taxable_colum1.ValueMember = "yesno"
+        Me.surpenfai_taxable_colum1.Width = 60
+        '
+        'DataGridViewTextBoxColumn28
+        '
+        Me.DataGridViewTextBoxColumn28.DataPropertyName = "slide_rate"
+        Me.DataGridViewTextBoxColumn28.HeaderText = "スライド率"
+        Me.DataGridViewTextBoxColumn28.Name = "DataGridViewTextBoxColumn28"
+        Me.DataGridViewTextBoxColumn28.Width = 78
+        '
+        'surpenfai_family_no_colum1
+        '
+        Me.surpenfai_family_no_colum1.DataPropertyName = "family_no"
+        Me.surpenfai_family_no_colum1.HeaderText = "family_no"
+        Me.surpenfai_family_no_colum1.Name = "surpenfai_family_no_colum1"
+        Me.surpenfai_family_no_colum1.Visible = False
+        '
+        'surpenfai_fami_pat_no_colum1
+        '
+        Me.surpenfai_fami_pat_no_colum1.DataPropertyName = "fami_pat_no"
+        Me.surpenfai_fami_pat_no_colum1.HeaderText = "fami_pat_no"
+        Me.surpenfai_fami_pat_no_colum1.Name = "surpenfai_fami_pat_no_colum1"
+        Me.surpenfai_fami_pat_no_colum1.Visible = False
+        '
+        'surpenfai_surpen_fai_no_colum1
+        '
+        Me.surpenfai_surpen_fai_no_colum1.DataPropertyName = "surpen_fai_no"
+        Me.surpenfai_surpen_fai_no_colum1.HeaderText = "surpen_fai_no"
+        Me.surpenfai_surpen_fai_no_colum1.Name = "surpenfai_surpen_fai_no_colum1"
+        Me.surpenfai_surpen_fai_no_colum1.Visible = False
+        '
+        'surpen_fai_end_panel
+        '
+        Me.surpen_fai_end_panel.Location = New System.Drawing.Point(3, 326)
+        Me.surpen_fai_end_panel.Name = "surpen_fai_end_panel"
+        Me.surpen_fai_end_panel.Size = New System.Drawing.Size(975, 2)
+        Me.surpen_fai_end_panel.TabIndex = 1
+        '
+        'bus_bene_group
+        '
+        Me.bus_bene_group.Controls.Add(Me.bus_bene_chk)
+        Me.bus_bene_group.Controls.Add(Me.TableLayoutPanel3)
+        Me.bus_bene_group.Controls.Add(Me.Panel130)
+        Me.bus_bene_group.Controls.Add(Me.bus_bene_panel)
+        Me.bus_bene_group.Controls.Add(Me.bus_bene_panel2)
+        Me.bus_bene_group.Location = New System.Drawing.Point(3, 332)
+        Me.bus_bene_group.Name = "bus_bene_group"
+        Me.bus_bene_group.Size = New System.Drawing.Size(975, 120)
+        Me.bus_bene_group.TabIndex = 2
+        Me.bus_bene_group.TabStop = False
+        Me.bus_bene_group.Text = " 企業手当て "
+        '
+        'bus_bene_chk
+        '
+        Me.bus_bene_chk.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Fampattblf1BindingSource, "bus_bene_chk", True))
+        Me.bus_bene_chk.AutoSize = True
+        Me.bus_bene_chk.Location = New System.Drawing.Point(6, 20)
+        Me.bus_bene_chk.Name = "bus_bene_chk"
+        Me.bus_bene_chk.Size = New System.Drawing.Size(65, 16)
+        Me.bus_bene_chk.TabIndex = 0
+        Me.bus_bene_chk.Text = "該当なし"
+        Me.bus_bene_chk.UseVisualStyleBackColor = True
+        '
+        'TableLayoutPanel3
+        '
+        Me.TableLayoutPanel3.ColumnCount = 8
+        Me.TableLayoutPanel3.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 57.0!))
+        Me.TableLayoutPanel3.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 110.0!))
+        Me.TableLayoutPanel3.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 110.0!))
+        Me.TableLayoutPanel3.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 110.0!))
+        Me.TableLayoutPanel3.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 110.0!))
+        Me.TableLayoutPanel3.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 110.0!))
+        Me.TableLayoutPanel3.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 110.0!))
+        Me.TableLayoutPanel3.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 110.0!))
+        Me.TableLayoutPanel3.Controls.Add(Me.Bus_bene_fs_no_label, 1, 0)
+        Me.TableLayoutPanel3.Controls.Add(Me.Death_retire_20_label, 2, 0)
+        Me.TableLayoutPanel3.Controls.Add(Me.Death_retire_30_label, 3, 0)
+        Me.TableLayoutPanel3.Controls.Add(Me.Death_retire_40_label, 4, 0)
+        Me.TableLayoutPanel3.Controls.Add(Me.Death_retire_50_label, 5, 0)
+        Me.TableLayoutPanel3.Controls.Add(Me.Bedrid_yea_val_label, 6, 0)
+        Me.TableLayoutPanel3.Controls.Add(Me.Bedrid_bene_year_label, 7, 0)
+        Me.TableLayoutPanel3.RowCount = 1
+        Me.TableLayoutPanel3.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 16.0!))
+        Me.TableLayoutPanel3.Location = New System.Drawing.Point(6, 38)
+        Me.TableLayoutPanel3.Name = "TableLayoutPanel3"
+        Me.TableLayoutPanel3.Size = New System.Drawing.Size(963, 16)
+        Me.TableLayoutPanel3.TabIndex = 1
+        '
+        'Bus_bene_fs_no_label
+        '
+        Me.Bus_bene_fs_no_label.AutoSize = True
+        Me.Bus_bene_fs_no_label.Location = New System.Drawing.Point(60, 2)
+        Me.Bus_bene_fs_no_label.Name = "Bus_bene_fs_no_label"
+        Me.Bus_bene_fs_no_label.Size = New System.Drawing.Size(108, 12)
+        Me.Bus_bene_fs_no_label.TabIndex = 0
+        Me.Bus_bene_fs_no_label.Text = "対象者"
+        '
+        'Death_retire_20_label
+        '
+        Me.Death_retire_20_label.AutoSize = True
+        Me.Death_retire_20_label.Location = New System.Drawing.Point(170, 2)
+        Me.Death_retire_20_label.Name = "Death_retire_20_label"
+        Me.Death_retire_20_label.Size = New System.Drawing.Size(108, 12)
+        Me.Death_retire_20_label.TabIndex = 1
+        Me.Death_retire_20_label.Text = "死亡退職金（20代）"
+        '
+        'Death_retire_30_label
+        '
+        Me.Death_retire_30_label.AutoSize = True
+        Me.Death_retire_30_label.Location = New System.Drawing.Point(280, 2)
+        Me.Death_retire_30_label.Name = "Death_retire_30_label"
+        Me.Death_retire_30_label.Size = New System.Drawing.Size(108, 12)
+        Me.Death_retire_30_label.TabIndex = 2
+        Me.Death_retire_30_label.Text = "死亡退職金（30代）"
+        '
+        'Death_retire_40_label
+        '
+        Me.Death_retire_40_label.AutoSize = True
+        Me.Death_retire_40_label.Location = New System.Drawing.Point(390, 2)
+        Me.Death_retire_40_label.Name = "Death_retire_40_label"
+        Me.Death_retire_40_label.Size = New System.Drawing.Size(108, 12)
+        Me.Death_retire_40_label.TabIndex = 3
+        Me.Death_retire_40_label.Text = "死亡退職金（40代）"
+        '
+        'Death_retire_50_label
+        '
+        Me.Death_retire_50_label.AutoSize = True
+        Me.Death_retire_50_label.Location = New System.Drawing.Point(500, 2)
+        Me.Death_retire_50_label.Name = "Death_retire_50_label"
+        Me.Death_retire_50_label.Size = New System.Drawing.Size(108, 12)
+        Me.Death_retire_50_label.TabIndex = 4
+        Me.Death_retire_50_label.Text = "死亡退職金（50代）"
+        '
+        'Bedrid_yea_val_label
+        '
+        Me.Bedrid_yea_val_label.AutoSize = True
+        Me.Bedrid_yea_val_label.Location = New System.Drawing.Point(610, 2)
+        Me.Bedrid_yea_val_label.Name = "Bedrid_yea_val_label"
+        Me.Bedrid_yea_val_label.Size = New System.Drawing.Size(108, 12)
+        Me.Bedrid_yea_val_label.TabIndex = 5
+        Me.Bedrid_yea_val_label.Text = "就業不能給付年額"
+        '
+        'Bedrid_bene_year_label
+        '
+        Me.Bedrid_bene_year_label.AutoSize = True
+        Me.Bedrid_bene_year_label.Location = New System.Drawing.Point(720, 2)
+        Me.Bedrid_bene_year_label.Name = "Bedrid_bene_year_label"
+        Me.Bedrid_bene_year_label.Size = New System.Drawing.Size(108, 12)
+        Me.Bedrid_bene_year_label.TabIndex = 6
+        Me.Bedrid_bene_year_label.Text = "給付年数"
+        '
+        'Panel130
+        '
+        Me.Panel130.Location = New System.Drawing.Point(0, 0)
+        Me.Panel130.Name = "Panel130"
+        Me.Panel130.Size = New System.Drawing.Size(1, 1)
+        Me.Panel130.TabIndex = 2
+        Me.Panel130.Visible = False
+        '
+        'bus_bene_panel
+        '
+        Me.bus_bene_panel.Controls.Add(Me.Bedrid_yea_valTextBox1)
+        Me.bus_bene_panel.Controls.Add(Me.Bus_bene_fs_noTextBox1)
+        Me.bus_bene_panel.Controls.Add(Me.Bedrid_bene_yearTextBox1)
+        Me.bus_bene_panel.Controls.Add(Me.Death_retire_50TextBox1)
+        Me.bus_bene_panel.Controls.Add(Me.Death_retire_40TextBox1)
+        Me.bus_bene_panel.Controls.Add(Me.Death_retire_30TextBox1)
+        Me.bus_bene_panel.Controls.Add(Me.Death_retire_20TextBox1)
+        Me.bus_bene_panel.Controls.Add(Me.Bedrid_bene_val_label)
+        Me.bus_bene_panel.Location = New System.Drawing.Point(6, 58)
+        Me.bus_bene_panel.Name = "bus_bene_panel"
+        Me.bus_bene_panel.Size = New System.Drawing.Size(963, 24)
+        Me.bus_bene_panel.TabIndex = 3
+        '
+        'Bedrid_yea_valTextBox1
+        '
+        Me.Bedrid_yea_valTextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BusbenetblBindingSource, "bedrid_yea_val", True))
+        Me.Bedrid_yea_valTextBox1.Location = New System.Drawing.Point(610, 2)
+        Me.Bedrid_yea_valTextBox1.Name = "Bedrid_yea_valTextBox1"
+        Me.Bedrid_yea_valTextBox1.Size = New System.Drawing.Size(100, 19)
+        Me.Bedrid_yea_valTextBox1.TabIndex = 0
+        '
+        'Bus_bene_fs_noTextBox1
+        '
+        Me.Bus_bene_fs_noTextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BusbenetblBindingSource, "bus_bene_fs_no", True))
+        Me.Bus_bene_fs_noTextBox1.Location = New System.Drawing.Point(60, 2)
+        Me.Bus_bene_fs_noTextBox1.Name = "Bus_bene_fs_noTextBox1"
+        Me.Bus_bene_fs_noTextBox1.Size = New System.Drawing.Size(100, 19)
+        Me.Bus_bene_fs_noTextBox1.TabIndex = 1
+        '
+        'Bedrid_bene_yearTextBox1
+        '
+        Me.Bedrid_bene_yearTextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BusbenetblBindingSource, "bedrid_bene_year", True))
+        Me.Bedrid_bene_yearTextBox1.Location = New System.Drawing.Point(720, 2)
+        Me.Bedrid_bene_yearTextBox1.Name = "Bedrid_bene_yearTextBox1"
+        Me.Bedrid_bene_yearTextBox1.Size = New System.Drawing.Size(100, 19)
+        Me.Bedrid_bene_yearTextBox1.TabIndex = 2
+        '
+        'Death_retire_50TextBox1
+        '
+        Me.Death_retire_50TextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BusbenetblBindingSource, "death_retire_50", True))
+        Me.Death_retire_50TextBox1.Location = New System.Drawing.Point(500, 2)
+        Me.Death_retire_50TextBox1.Name = "Death_retire_50TextBox1"
+        Me.Death_retire_50TextBox1.Size = New System.Drawing.Size(100, 19)
+        Me.Death_retire_50TextBox1.TabIndex = 3
+        '
+        'Death_retire_40TextBox1
+        '
+        Me.Death_retire_40TextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BusbenetblBindingSource, "death_retire_40", True))
+        Me.Death_retire_40TextBox1.Location = New System.Drawing.Point(390, 2)
+        Me.Death_retire_40TextBox1.Name = "Death_retire_40TextBox1"
+        Me.Death_retire_40TextBox1.Size = New System.Drawing.Size(100, 19)
+        Me.Death_retire_40TextBox1.TabIndex = 4
+        '
+        'Death_retire_30TextBox1
+        '
+        Me.Death_retire_30TextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BusbenetblBindingSource, "death_retire_30", True))
+        Me.Death_retire_30TextBox1.Location = New System.Drawing.Point(280, 2)
+        Me.Death_retire_30TextBox1.Name = "Death_retire_30TextBox1"
+        Me.Death_retire_30TextBox1.Size = New System.Drawing.Size(100, 19)
+        Me.Death_retire_30TextBox1.TabIndex = 5
+        '
+        'Death_retire_20TextBox1
+        '
+        Me.Death_retire_20TextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BusbenetblBindingSource, "death_retire_20", True))
+        Me.Death_retire_20TextBox1.Location = New System.Drawing.Point(170, 2)
+        Me.Death_retire_20TextBox1.Name = "Death_retire_20TextBox1"
+        Me.Death_retire_20TextBox1.Size = New System.Drawing.Size(100, 19)
+        Me.Death_retire_20TextBox1.TabIndex = 6
+        '
+        'Bedrid_bene_val_label
+        '
+        Me.Bedrid_bene_val_label.AutoSize = True
+        Me.Bedrid_bene_val_label.Location = New System.Drawing.Point(3, 6)
+        Me.Bedrid_bene_val_label.Name = "Bedrid_bene_val_label"
+        Me.Bedrid_bene_val_label.Size = New System.Drawing.Size(50, 12)
+        Me.Bedrid_bene_val_label.TabIndex = 7
+        Me.Bedrid_bene_val_label.Text = "本人"
+        '
+        'bus_bene_panel2
+        '
+        Me.bus_bene_panel2.Controls.Add(Me.Bedrid_yea_yearTextBox2)
+        Me.bus_bene_panel2.Controls.Add(Me.Death_retire_50TextBox2)
+        Me.bus_bene_panel2.Controls.Add(Me.Death_retire_40TextBox2)
+        Me.bus_bene_panel2.Controls.Add(Me.Death_retire_30TextBox2)
+        Me.bus_bene_panel2.Controls.Add(Me.Bedrid_yea_valTextBox2)
+        Me.bus_bene_panel2.Controls.Add(Me.Death_retire_20TextBox2)
+        Me.bus_bene_panel2.Controls.Add(Me.Bus_bene_fs_noTextBox2)
+        Me.bus_bene_panel2.Controls.Add(Me.Bedrid_bene_val_label2)
+        Me.bus_bene_panel2.Location = New System.Drawing.Point(6, 86)
+        Me.bus_bene_panel2.Name = "bus_bene_panel2"
+        Me.bus_bene_panel2.Size = New System.Drawing.Size(963, 24)
+        Me.bus_bene_panel2.TabIndex = 4
+        '
+        'Bedrid_yea_yearTextBox2
+        '
+        Me.Bedrid_yea_yearTextBox2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Busbenetbl1BindingSource, "bedrid_bene_year", True))
+        Me.Bedrid_yea_yearTextBox2.Location = New System.Drawing.Point(720, 2)
+        Me.Bedrid_yea_yearTextBox2.Name = "Bedrid_yea_yearTextBox2"
+        Me.Bedrid_yea_yearTextBox2.Size = New System.Drawing.Size(100, 19)
+        Me.Bedrid_yea_yearTextBox2.TabIndex = 0
+        '
+        'Death_retire_50TextBox2
+        '
+        Me.Death_retire_50TextBox2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Busbenetbl1BindingSource, "death_retire_50", True))
+        Me.Death_retire_50TextBox2.Location = New System.Drawing.Point(500, 2)
+        Me.Death_retire_50TextBox2.Name = "Death_retire_50TextBox2"
+        Me.Death_retire_50TextBox2.Size = New System.Drawing.Size(100, 19)
+        Me.Death_retire_50TextBox2.TabIndex = 1
+        '
+        'Death_retire_40TextBox2
+        '
+        Me.Death_retire_40TextBox2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Busbenetbl1BindingSource, "death_retire_40", True))
+        Me.Death_retire_40TextBox2.Location = New System.Drawing.Point(390, 2)
+        Me.Death_retire_40TextBox2.Name = "Death_retire_40TextBox2"
+        Me.Death_retire_40TextBox2.Size = New System.Drawing.Size(100, 19)
+        Me.Death_retire_40TextBox2.TabIndex = 2
+        '
+        'Death_retire_30TextBox2
+        '
+        Me.Death_retire_30TextBox2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Busbenetbl1BindingSource, "death_retire_30", True))
+        Me.Death_retire_30TextBox2.Location = New System.Drawing.Point(280, 2)
+        Me.Death_retire_30TextBox2.Name = "Death_retire_30TextBox2"
+        Me.Death_retire_30TextBox2.Size = New System.Drawing.Size(100, 19)
+        Me.Death_retire_30TextBox2.TabIndex = 3
+        '
+        'Bedrid_yea_valTextBox2
+        '
+        Me.Bedrid_yea_valTextBox2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Busbenetbl1BindingSource, "bedrid_yea_val", True))
+        Me.Bedrid_yea_valTextBox2.Location = New System.Drawing.Point(610, 2)
+        Me.Bedrid_yea_valTextBox2.Name = "Bedrid_yea_valTextBox2"
+        Me.Bedrid_yea_valTextBox2.Size = New System.Drawing.Size(100, 19)
+        Me.Bedrid_yea_valTextBox2.TabIndex = 4
+        '
+        'Death_retire_20TextBox2
+        '
+        Me.Death_retire_20TextBox2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Busbenetbl1BindingSource, "death_retire_20", True))
+        Me.Death_retire_20TextBox2.Location = New System.Drawing.Point(170, 2)
+        Me.Death_retire_20TextBox2.Name = "Death_retire_20TextBox2"
+        Me.Death_retire_20TextBox2.Size = New System.Drawing.Size(100, 19)
+        Me.Death_retire_20TextBox2.TabIndex = 5
+        '
+        'Bus_bene_fs_noTextBox2
+        '
+        Me.Bus_bene_fs_noTextBox2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Busbenetbl1BindingSource, "bus_bene_fs_no", True))
+        Me.Bus_bene_fs_noTextBox2.Location = New System.Drawing.Point(60, 2)
+        Me.Bus_bene_fs_noTextBox2.Name = "Bus_bene_fs_noTextBox2"
+        Me.Bus_bene_fs_noTextBox2.Size = New System.Drawing.Size(100, 19)
+        Me.Bus_bene_fs_noTextBox2.TabIndex = 6
+        '
+        'Bedrid_bene_val_label2
+        '
+        Me.Bedrid_bene_val_label2.AutoSize = True
+        Me.Bedrid_bene_val_label2.Location = New System.Drawing.Point(3, 6)
+        Me.Bedrid_bene_val_label2.Name = "Bedrid_bene_val_label2"
+        Me.Bedrid_bene_val_label2.Size = New System.Drawing.Size(50, 12)
+        Me.Bedrid_bene_val_label2.TabIndex = 7
+        Me.Bedrid_bene_val_label2.Text = "配偶者"
+        '
+        'eme_loan_group
+        '
+        Me.eme_loan_group.Controls.Add(Me.eme_loan_chk)
+        Me.eme_loan_group.Controls.Add(Me.eme_loan_text)
+        Me.eme_loan_group.Controls.Add(Me.eme_loan_datalist)
+        Me.eme_loan_group.Location = New System.Drawing.Point(3, 456)
+        Me.eme_loan_group.Name = "eme_loan_group"
+        Me.eme_loan_group.Size = New System.Drawing.Size(975, 181)
+        Me.eme_loan_group.TabIndex = 3
+        Me.eme_loan_group.TabStop = False
+        Me.eme_loan_group.Text = " 住宅ローン以外のローン "
+        '
+        'eme_loan_chk
+        '
+        Me.eme_loan_chk.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Fampattblf1BindingSource, "eme_loan_chk", True))
+        Me.eme_loan_chk.AutoSize = True
+        Me.eme_loan_chk.Location = New System.Drawing.Point(6, 20)
+        Me.eme_loan_chk.Name = "eme_loan_chk"
+        Me.eme_loan_chk.Size = New System.Drawing.Size(65, 16)
+        Me.eme_loan_chk.TabIndex = 0
+        Me.eme_loan_chk.Text = "該当なし"
+        Me.eme_loan_chk.UseVisualStyleBackColor = True
+        '
+        'eme_loan_text
+        '
+        Me.eme_loan_text.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Fampattblf1BindingSource, "eme_loan_all", True))
+        Me.eme_loan_text.Location = New System.Drawing.Point(77, 18)
+        Me.eme_loan_text.Name = "eme_loan_text"
+        Me.eme_loan_text.ReadOnly = True
+        Me.eme_loan_text.Size = New System.Drawing.Size(90, 19)
+        Me.eme_loan_text.TabIndex = 1
+        '
+        'eme_loan_datalist
+        '
+        Me.eme_loan_datalist.AllowUserToResizeRows = False
+        Me.eme_loan_datalist.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.eme_loan_datalist.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.emeloan_mno_colum, Me.emeloan_nominee_colum, Me.emeloan_originalloan_colum, Me.emeloan_lender_colum, Me.repayment_mno, Me.emeloan_borrowrate_colum, Me.emeloan_repaystart_colum, Me.emeloan_repayend_colum, Me.emeloan_annualpay_colum, Me.emeloan_selshouldselmno_colum, Me.emeloan_sposhouldselmno_colum, Me.emeloan_selincapselmno_colum, Me.emeloan_spoincapselmno_colum, Me.IdDataGridViewTextBoxColumn20, Me.emeloan_family_no_colum, Me.emeloan_fami_pat_no_colum, Me.EmeloannoDataGridViewTextBoxColumn})
+        Me.eme_loan_datalist.DataSource = Me.EmeloantblBindingSource
+        Me.eme_loan_datalist.Location = New System.Drawing.Point(6, 41)
+        Me.eme_loan_datalist.Name = "eme_loan_datalist"
+        Me.eme_loan_datalist.RowTemplate.Height = 21
+        Me.eme_loan_datalist.Size = New System.Drawing.Size(963, 130)
+        Me.eme_loan_datalist.TabIndex = 2
+        '
+        'emeloan_mno_colum
+        '
+        Me.emeloan_mno_colum.DataPropertyName = "loan_mno"
+        Me.emeloan_mno_colum.HeaderText = "ローン種類"
+        Me.emeloan_mno_colum.Name = "emeloan_mno_colum"
+        Me.emeloan_mno_colum.Width = 78
+        '
+        'emeloan_nominee_colum
+        '
+        Me.emeloan_nominee_colum.DataPropertyName = "nominee"
+        Me.emeloan_nominee_colum.HeaderText = "名義"
+        Me.emeloan_nominee_colum.Name = "emeloan_nominee_colum"
+        Me.emeloan_nominee_colum.Width = 60
+        '
+        'emeloan_originalloan_colum
+        '
+        Me.emeloan_originalloan_colum.DataPropertyName = "original_loan"
+        Me.emeloan_originalloan_colum.HeaderText = "借入額"
+        Me.emeloan_originalloan_colum.Name = "emeloan_originalloan_colum"
+        Me.emeloan_originalloan_colum.Width = 60
+        '
+        'emeloan_lender_colum
+        '
+        Me.emeloan_lender_colum.DataPropertyName = "lender"
+        Me.emeloan_lender_colum.HeaderText = "借入先"
+        Me.emeloan_lender_colum.Name = "emeloan_lender_colum"
+        Me.emeloan_lender_colum.Width = 60
+        '
+        'repayment_mno
+        '
+        Me.repayment_mno.DataSource = Me.RepaymentmstBindingSource
+        Me.repayment_mno.DataPropertyName = "repayment_mno"
+        Me.repayment_mno.DisplayMember = "repayment"
+        Me.repayment_mno.HeaderText = "返済方法"
+        Me.repayment_mno.Name = "repayment_mno"
+        Me.repayment_mno.ValueMember = "repayment"
+        Me.repayment_mno.Width = 66
+        '
+        'emeloan_borrowrate_colum
+        '
+        Me.emeloan_borrowrate_colum.DataPropertyName = "borrow_rate"
+        Me.emeloan_borrowrate_colum.HeaderText = "金利"
+        Me.emeloan_borrowrate_colum.Name = "emeloan_borrowrate_colum"
+        Me.emeloan_borrowrate_colum.Width = 60
+        '
+        'emeloan_repaystart_colum
+        '
+        Me.emeloan_repaystart_colum.DataPropertyName = "repay_start"
+        Me.emeloan_repaystart_colum.HeaderText = "返済開始"
+        Me.emeloan_repaystart_colum.Name = "emeloan_repaystart_colum"
+        Me.emeloan_repaystart_colum.Width = 66
+        '
+        'emeloan_repayend_colum
+        '
+        Me.emeloan_repayend_colum.DataPropertyName = "repay_end"
+        Me.emeloan_repayend_colum.HeaderText = "返済終了"
+        Me.emeloan_repayend_colum.Name = "emeloan_repayend_colum"
+        Me.emeloan_repayend_colum.Width = 66
+        '
+        'emeloan_annualpay_colum
+        '
+        Me.emeloan_annualpay_colum.DataPropertyName = "annual_pay"
+        Me.emeloan_annualpay_colum.HeaderText = "年間返済額"
+        Me.emeloan_annualpay_colum.Name = "emeloan_annualpay_colum"
+        Me.emeloan_annualpay_colum.Width = 78
+        '
+        'emeloan_selshouldselmno_colum
+        '
+        Me.emeloan_selshouldselmno_colum.DataSource = Me.IfselmstBindingSource
+        Me.emeloan_selshouldselmno_colum.DataPropertyName = "sel_should_sel_mno"
+        Me.emeloan_selshouldselmno_colum.DisplayMember = "if_sel_name"
+        Me.emeloan_selshouldselmno_colum.HeaderText = "本万が一"
+        Me.emeloan_selshouldselmno_colum.Name = "emeloan_selshouldselmno_colum"
+        Me.emeloan_selshouldselmno_colum.ValueMember = "if_sel_name"
+        Me.emeloan_selshouldselmno_colum.Width = 66
     End Sub
 
 End Class

@@ -7,1024 +7,6 @@ Partial Class Form1
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponentPart5()
         '
-        'subinc_chi_edu_school_test_val_btn1
-        '
-        Me.subinc_chi_edu_school_test_val_btn1.Location = New System.Drawing.Point(620, 17)
-        Me.subinc_chi_edu_school_test_val_btn1.Name = "subinc_chi_edu_school_test_val_btn1"
-        Me.subinc_chi_edu_school_test_val_btn1.Size = New System.Drawing.Size(100, 23)
-        Me.subinc_chi_edu_school_test_val_btn1.TabIndex = 18
-        Me.subinc_chi_edu_school_test_val_btn1.Text = "教育費参考資料"
-        Me.subinc_chi_edu_school_test_val_btn1.UseVisualStyleBackColor = True
-        '
-        'subinc_chi_edu_school_type_panel1
-        '
-        Me.subinc_chi_edu_school_type_panel1.Controls.Add(Me.subinc_chi_edu_area_mno1)
-        Me.subinc_chi_edu_school_type_panel1.Controls.Add(Me.subinc_chi_edu_area_label1)
-        Me.subinc_chi_edu_school_type_panel1.Controls.Add(Me.subinc_chi_edu_study_mno1)
-        Me.subinc_chi_edu_school_type_panel1.Controls.Add(Me.subinc_chi_edu_colleges_label1)
-        Me.subinc_chi_edu_school_type_panel1.Controls.Add(Me.subinc_chi_edu_college_mno1)
-        Me.subinc_chi_edu_school_type_panel1.Controls.Add(Me.subinc_chi_edu_high_school_mno1)
-        Me.subinc_chi_edu_school_type_panel1.Controls.Add(Me.subinc_chi_edu_mid_school_mno1)
-        Me.subinc_chi_edu_school_type_panel1.Controls.Add(Me.subinc_chi_edu_ele_school_mno1)
-        Me.subinc_chi_edu_school_type_panel1.Controls.Add(Me.subinc_chi_edu_kind_school_mno1)
-        Me.subinc_chi_edu_school_type_panel1.Controls.Add(Me.subinc_chi_edu_school_type_label1)
-        Me.subinc_chi_edu_school_type_panel1.Controls.Add(Me.subinc_chi_edu_college_label1)
-        Me.subinc_chi_edu_school_type_panel1.Controls.Add(Me.subinc_chi_edu_high_school_label1)
-        Me.subinc_chi_edu_school_type_panel1.Controls.Add(Me.subinc_chi_edu_mid_school_label1)
-        Me.subinc_chi_edu_school_type_panel1.Controls.Add(Me.subinc_chi_edu_ele_school_label1)
-        Me.subinc_chi_edu_school_type_panel1.Controls.Add(Me.subinc_chi_edu_kind_school_label1)
-        Me.subinc_chi_edu_school_type_panel1.Location = New System.Drawing.Point(3, 26)
-        Me.subinc_chi_edu_school_type_panel1.Name = "subinc_chi_edu_school_type_panel1"
-        Me.subinc_chi_edu_school_type_panel1.Size = New System.Drawing.Size(941, 46)
-        Me.subinc_chi_edu_school_type_panel1.TabIndex = 10
-        '
-        'subinc_chi_edu_area_mno1
-        '
-        Me.subinc_chi_edu_area_mno1.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl4_1BindingSource, "area_mno", True))
-        Me.subinc_chi_edu_area_mno1.DataSource = Me.Areamst4BindingSource1
-        Me.subinc_chi_edu_area_mno1.DisplayMember = "area_name"
-        Me.subinc_chi_edu_area_mno1.FormattingEnabled = True
-        Me.subinc_chi_edu_area_mno1.Location = New System.Drawing.Point(730, 19)
-        Me.subinc_chi_edu_area_mno1.Name = "subinc_chi_edu_area_mno1"
-        Me.subinc_chi_edu_area_mno1.Size = New System.Drawing.Size(100, 20)
-        Me.subinc_chi_edu_area_mno1.TabIndex = 0
-        '
-        'subinc_chi_edu_area_label1
-        '
-        Me.subinc_chi_edu_area_label1.AutoSize = True
-        Me.subinc_chi_edu_area_label1.Location = New System.Drawing.Point(730, 3)
-        Me.subinc_chi_edu_area_label1.Name = "subinc_chi_edu_area_label1"
-        Me.subinc_chi_edu_area_label1.Size = New System.Drawing.Size(100, 12)
-        Me.subinc_chi_edu_area_label1.TabIndex = 1
-        Me.subinc_chi_edu_area_label1.Text = "住まい"
-        '
-        'subinc_chi_edu_study_mno1
-        '
-        Me.subinc_chi_edu_study_mno1.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl4_1BindingSource, "study_mno", True))
-        Me.subinc_chi_edu_study_mno1.DataSource = Me.Studymst4BindingSource1
-        Me.subinc_chi_edu_study_mno1.DisplayMember = "study_name"
-        Me.subinc_chi_edu_study_mno1.FormattingEnabled = True
-        Me.subinc_chi_edu_study_mno1.Location = New System.Drawing.Point(620, 19)
-        Me.subinc_chi_edu_study_mno1.Name = "subinc_chi_edu_study_mno1"
-        Me.subinc_chi_edu_study_mno1.Size = New System.Drawing.Size(100, 20)
-        Me.subinc_chi_edu_study_mno1.TabIndex = 2
-        '
-        'subinc_chi_edu_colleges_label1
-        '
-        Me.subinc_chi_edu_colleges_label1.AutoSize = True
-        Me.subinc_chi_edu_colleges_label1.Location = New System.Drawing.Point(620, 3)
-        Me.subinc_chi_edu_colleges_label1.Name = "subinc_chi_edu_colleges_label1"
-        Me.subinc_chi_edu_colleges_label1.Size = New System.Drawing.Size(100, 12)
-        Me.subinc_chi_edu_colleges_label1.TabIndex = 3
-        Me.subinc_chi_edu_colleges_label1.Text = "学部"
-        '
-        'subinc_chi_edu_college_mno1
-        '
-        Me.subinc_chi_edu_college_mno1.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl4_1BindingSource, "collenge_mno", True))
-        Me.subinc_chi_edu_college_mno1.DataSource = Me.Collengemst4BindingSource1
-        Me.subinc_chi_edu_college_mno1.DisplayMember = "collenge_name"
-        Me.subinc_chi_edu_college_mno1.FormattingEnabled = True
-        Me.subinc_chi_edu_college_mno1.Location = New System.Drawing.Point(510, 19)
-        Me.subinc_chi_edu_college_mno1.Name = "subinc_chi_edu_college_mno1"
-        Me.subinc_chi_edu_college_mno1.Size = New System.Drawing.Size(100, 20)
-        Me.subinc_chi_edu_college_mno1.TabIndex = 4
-        '
-        'subinc_chi_edu_high_school_mno1
-        '
-        Me.subinc_chi_edu_high_school_mno1.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl4_1BindingSource, "high_school_mno", True))
-        Me.subinc_chi_edu_high_school_mno1.DataSource = Me.SchoolmstsiBindingSource
-        Me.subinc_chi_edu_high_school_mno1.DisplayMember = "school_name"
-        Me.subinc_chi_edu_high_school_mno1.FormattingEnabled = True
-        Me.subinc_chi_edu_high_school_mno1.Location = New System.Drawing.Point(400, 19)
-        Me.subinc_chi_edu_high_school_mno1.Name = "subinc_chi_edu_high_school_mno1"
-        Me.subinc_chi_edu_high_school_mno1.Size = New System.Drawing.Size(100, 20)
-        Me.subinc_chi_edu_high_school_mno1.TabIndex = 5
-        '
-        'subinc_chi_edu_mid_school_mno1
-        '
-        Me.subinc_chi_edu_mid_school_mno1.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl4_1BindingSource, "mid_school_mno", True))
-        Me.subinc_chi_edu_mid_school_mno1.DataSource = Me.Schoolmstsi1BindingSource1
-        Me.subinc_chi_edu_mid_school_mno1.DisplayMember = "school_name"
-        Me.subinc_chi_edu_mid_school_mno1.FormattingEnabled = True
-        Me.subinc_chi_edu_mid_school_mno1.Location = New System.Drawing.Point(290, 19)
-        Me.subinc_chi_edu_mid_school_mno1.Name = "subinc_chi_edu_mid_school_mno1"
-        Me.subinc_chi_edu_mid_school_mno1.Size = New System.Drawing.Size(100, 20)
-        Me.subinc_chi_edu_mid_school_mno1.TabIndex = 6
-        '
-        'subinc_chi_edu_ele_school_mno1
-        '
-        Me.subinc_chi_edu_ele_school_mno1.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl4_1BindingSource, "ele_school_mno", True))
-        Me.subinc_chi_edu_ele_school_mno1.DataSource = Me.Schoolmstsi2BindingSource1
-        Me.subinc_chi_edu_ele_school_mno1.DisplayMember = "school_name"
-        Me.subinc_chi_edu_ele_school_mno1.FormattingEnabled = True
-        Me.subinc_chi_edu_ele_school_mno1.Location = New System.Drawing.Point(180, 19)
-        Me.subinc_chi_edu_ele_school_mno1.Name = "subinc_chi_edu_ele_school_mno1"
-        Me.subinc_chi_edu_ele_school_mno1.Size = New System.Drawing.Size(100, 20)
-        Me.subinc_chi_edu_ele_school_mno1.TabIndex = 7
-        '
-        'subinc_chi_edu_kind_school_mno1
-        '
-        Me.subinc_chi_edu_kind_school_mno1.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl4_1BindingSource, "kind_school_mno", True))
-        Me.subinc_chi_edu_kind_school_mno1.DataSource = Me.Schoolmstsi3BindingSource1
-        Me.subinc_chi_edu_kind_school_mno1.DisplayMember = "school_name"
-        Me.subinc_chi_edu_kind_school_mno1.FormattingEnabled = True
-        Me.subinc_chi_edu_kind_school_mno1.Location = New System.Drawing.Point(70, 19)
-        Me.subinc_chi_edu_kind_school_mno1.Name = "subinc_chi_edu_kind_school_mno1"
-        Me.subinc_chi_edu_kind_school_mno1.Size = New System.Drawing.Size(100, 20)
-        Me.subinc_chi_edu_kind_school_mno1.TabIndex = 8
-        '
-        'subinc_chi_edu_school_type_label1
-        '
-        Me.subinc_chi_edu_school_type_label1.AutoSize = True
-        Me.subinc_chi_edu_school_type_label1.Location = New System.Drawing.Point(5, 24)
-        Me.subinc_chi_edu_school_type_label1.Name = "subinc_chi_edu_school_type_label1"
-        Me.subinc_chi_edu_school_type_label1.Size = New System.Drawing.Size(60, 12)
-        Me.subinc_chi_edu_school_type_label1.TabIndex = 9
-        Me.subinc_chi_edu_school_type_label1.Text = "学校種別"
-        '
-        'subinc_chi_edu_college_label1
-        '
-        Me.subinc_chi_edu_college_label1.AutoSize = True
-        Me.subinc_chi_edu_college_label1.Location = New System.Drawing.Point(510, 3)
-        Me.subinc_chi_edu_college_label1.Name = "subinc_chi_edu_college_label1"
-        Me.subinc_chi_edu_college_label1.Size = New System.Drawing.Size(100, 12)
-        Me.subinc_chi_edu_college_label1.TabIndex = 10
-        Me.subinc_chi_edu_college_label1.Text = "大学"
-        '
-        'subinc_chi_edu_high_school_label1
-        '
-        Me.subinc_chi_edu_high_school_label1.AutoSize = True
-        Me.subinc_chi_edu_high_school_label1.Location = New System.Drawing.Point(400, 3)
-        Me.subinc_chi_edu_high_school_label1.Name = "subinc_chi_edu_high_school_label1"
-        Me.subinc_chi_edu_high_school_label1.Size = New System.Drawing.Size(100, 12)
-        Me.subinc_chi_edu_high_school_label1.TabIndex = 11
-        Me.subinc_chi_edu_high_school_label1.Text = "高校"
-        '
-        'subinc_chi_edu_mid_school_label1
-        '
-        Me.subinc_chi_edu_mid_school_label1.AutoSize = True
-        Me.subinc_chi_edu_mid_school_label1.Location = New System.Drawing.Point(290, 3)
-        Me.subinc_chi_edu_mid_school_label1.Name = "subinc_chi_edu_mid_school_label1"
-        Me.subinc_chi_edu_mid_school_label1.Size = New System.Drawing.Size(100, 12)
-        Me.subinc_chi_edu_mid_school_label1.TabIndex = 12
-        Me.subinc_chi_edu_mid_school_label1.Text = "中学校"
-        '
-        'subinc_chi_edu_ele_school_label1
-        '
-        Me.subinc_chi_edu_ele_school_label1.AutoSize = True
-        Me.subinc_chi_edu_ele_school_label1.Location = New System.Drawing.Point(180, 3)
-        Me.subinc_chi_edu_ele_school_label1.Name = "subinc_chi_edu_ele_school_label1"
-        Me.subinc_chi_edu_ele_school_label1.Size = New System.Drawing.Size(100, 12)
-        Me.subinc_chi_edu_ele_school_label1.TabIndex = 13
-        Me.subinc_chi_edu_ele_school_label1.Text = "小学校"
-        '
-        'subinc_chi_edu_kind_school_label1
-        '
-        Me.subinc_chi_edu_kind_school_label1.AutoSize = True
-        Me.subinc_chi_edu_kind_school_label1.Location = New System.Drawing.Point(70, 3)
-        Me.subinc_chi_edu_kind_school_label1.Name = "subinc_chi_edu_kind_school_label1"
-        Me.subinc_chi_edu_kind_school_label1.Size = New System.Drawing.Size(100, 12)
-        Me.subinc_chi_edu_kind_school_label1.TabIndex = 14
-        Me.subinc_chi_edu_kind_school_label1.Text = "幼稚園"
-        '
-        'subinc_chi_edu_all_val_panel1
-        '
-        Me.subinc_chi_edu_all_val_panel1.Controls.Add(Me.subinc_chi_edu_all_upval_label1)
-        Me.subinc_chi_edu_all_val_panel1.Controls.Add(Me.subinc_chi_edu_all_vals_label1)
-        Me.subinc_chi_edu_all_val_panel1.Location = New System.Drawing.Point(851, 74)
-        Me.subinc_chi_edu_all_val_panel1.Name = "subinc_chi_edu_all_val_panel1"
-        Me.subinc_chi_edu_all_val_panel1.Size = New System.Drawing.Size(91, 46)
-        Me.subinc_chi_edu_all_val_panel1.TabIndex = 11
-        '
-        'subinc_chi_edu_all_upval_label1
-        '
-        Me.subinc_chi_edu_all_upval_label1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_1BindingSource, "upall_val", True))
-        Me.subinc_chi_edu_all_upval_label1.Location = New System.Drawing.Point(3, 30)
-        Me.subinc_chi_edu_all_upval_label1.Name = "subinc_chi_edu_all_upval_label1"
-        Me.subinc_chi_edu_all_upval_label1.Size = New System.Drawing.Size(80, 12)
-        Me.subinc_chi_edu_all_upval_label1.TabIndex = 0
-        '
-        'subinc_chi_edu_all_vals_label1
-        '
-        Me.subinc_chi_edu_all_vals_label1.AutoSize = True
-        Me.subinc_chi_edu_all_vals_label1.Location = New System.Drawing.Point(3, 3)
-        Me.subinc_chi_edu_all_vals_label1.Name = "subinc_chi_edu_all_vals_label1"
-        Me.subinc_chi_edu_all_vals_label1.Size = New System.Drawing.Size(60, 12)
-        Me.subinc_chi_edu_all_vals_label1.TabIndex = 1
-        Me.subinc_chi_edu_all_vals_label1.Text = "合計金額"
-        '
-        'subinc_child_edu_all_panel
-        '
-        Me.subinc_child_edu_all_panel.Controls.Add(Me.subinc_child_edu_all_label)
-        Me.subinc_child_edu_all_panel.Controls.Add(Me.subinc_child_edu_all_text)
-        Me.subinc_child_edu_all_panel.Location = New System.Drawing.Point(6, 1062)
-        Me.subinc_child_edu_all_panel.Name = "subinc_child_edu_all_panel"
-        Me.subinc_child_edu_all_panel.Size = New System.Drawing.Size(202, 29)
-        Me.subinc_child_edu_all_panel.TabIndex = 10
-        '
-        'subinc_child_edu_all_label
-        '
-        Me.subinc_child_edu_all_label.AutoSize = True
-        Me.subinc_child_edu_all_label.Location = New System.Drawing.Point(3, 7)
-        Me.subinc_child_edu_all_label.Name = "subinc_child_edu_all_label"
-        Me.subinc_child_edu_all_label.Size = New System.Drawing.Size(98, 12)
-        Me.subinc_child_edu_all_label.TabIndex = 0
-        Me.subinc_child_edu_all_label.Text = "お子様の教育合計"
-        '
-        'subinc_child_edu_all_text
-        '
-        Me.subinc_child_edu_all_text.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Emergencypattbl3BindingSource, "education_all", True))
-        Me.subinc_child_edu_all_text.Location = New System.Drawing.Point(103, 3)
-        Me.subinc_child_edu_all_text.Name = "subinc_child_edu_all_text"
-        Me.subinc_child_edu_all_text.ReadOnly = True
-        Me.subinc_child_edu_all_text.Size = New System.Drawing.Size(90, 19)
-        Me.subinc_child_edu_all_text.TabIndex = 1
-        '
-        'subinc_child_mar_panel
-        '
-        Me.subinc_child_mar_panel.Controls.Add(Me.subinc_child_mar_group)
-        Me.subinc_child_mar_panel.Location = New System.Drawing.Point(3, 1118)
-        Me.subinc_child_mar_panel.Name = "subinc_child_mar_panel"
-        Me.subinc_child_mar_panel.Size = New System.Drawing.Size(969, 221)
-        Me.subinc_child_mar_panel.TabIndex = 1
-        '
-        'subinc_child_mar_group
-        '
-        Me.subinc_child_mar_group.Controls.Add(Me.subinc_child_mar_chk)
-        Me.subinc_child_mar_group.Controls.Add(Me.subinc_child_mar_datalist)
-        Me.subinc_child_mar_group.Controls.Add(Me.subinc_child_mar_all_panel)
-        Me.subinc_child_mar_group.Location = New System.Drawing.Point(3, 3)
-        Me.subinc_child_mar_group.Name = "subinc_child_mar_group"
-        Me.subinc_child_mar_group.Size = New System.Drawing.Size(963, 211)
-        Me.subinc_child_mar_group.TabIndex = 0
-        Me.subinc_child_mar_group.TabStop = False
-        Me.subinc_child_mar_group.Text = " お子様への援助 "
-        '
-        'subinc_child_mar_chk
-        '
-        Me.subinc_child_mar_chk.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Emergencypattbl3BindingSource, "child_mar_chk", True))
-        Me.subinc_child_mar_chk.AutoSize = True
-        Me.subinc_child_mar_chk.Location = New System.Drawing.Point(6, 20)
-        Me.subinc_child_mar_chk.Name = "subinc_child_mar_chk"
-        Me.subinc_child_mar_chk.Size = New System.Drawing.Size(65, 16)
-        Me.subinc_child_mar_chk.TabIndex = 0
-        Me.subinc_child_mar_chk.Text = "該当なし"
-        Me.subinc_child_mar_chk.UseVisualStyleBackColor = True
-        '
-        'subinc_child_mar_datalist
-        '
-        Me.subinc_child_mar_datalist.AllowUserToResizeRows = False
-        Me.subinc_child_mar_datalist.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.subinc_child_mar_datalist.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.subincchildmar_fsno_colum, Me.subincchildmar_hopeaidage_colum, Me.DataGridViewTextBoxColumn45, Me.subincchildmar_hopeaidval_colum, Me.IdDataGridViewTextBoxColumn43, Me.subincchildmar_family_no_colum, Me.subincchildmar_fami_pat_no_colum, Me.ChildmarnoDataGridViewTextBoxColumn4, Me.subincchildmar_emergency_pat_no_colum})
-        Me.subinc_child_mar_datalist.DataSource = Me.Emechimartbl3BindingSource
-        Me.subinc_child_mar_datalist.Location = New System.Drawing.Point(6, 38)
-        Me.subinc_child_mar_datalist.Name = "subinc_child_mar_datalist"
-        Me.subinc_child_mar_datalist.RowTemplate.Height = 21
-        Me.subinc_child_mar_datalist.Size = New System.Drawing.Size(951, 130)
-        Me.subinc_child_mar_datalist.TabIndex = 1
-        '
-        'subincchildmar_fsno_colum
-        '
-        Me.subincchildmar_fsno_colum.DataSource = Me.FamstrutblchiBindingSource
-        Me.subincchildmar_fsno_colum.DataPropertyName = "child_mar_fs_no"
-        Me.subincchildmar_fsno_colum.DisplayMember = "fam_name"
-        Me.subincchildmar_fsno_colum.HeaderText = "お子様"
-        Me.subincchildmar_fsno_colum.Name = "subincchildmar_fsno_colum"
-        Me.subincchildmar_fsno_colum.ValueMember = "fam_name"
-        Me.subincchildmar_fsno_colum.Width = 60
-        '
-        'subincchildmar_hopeaidage_colum
-        '
-        Me.subincchildmar_hopeaidage_colum.DataPropertyName = "hope_aid_age"
-        Me.subincchildmar_hopeaidage_colum.HeaderText = "援助年齢"
-        Me.subincchildmar_hopeaidage_colum.Name = "subincchildmar_hopeaidage_colum"
-        Me.subincchildmar_hopeaidage_colum.Width = 66
-        '
-        'DataGridViewTextBoxColumn45
-        '
-        Me.DataGridViewTextBoxColumn45.DataPropertyName = "hope_aid_year"
-        Me.DataGridViewTextBoxColumn45.HeaderText = "援助年"
-        Me.DataGridViewTextBoxColumn45.Name = "DataGridViewTextBoxColumn45"
-        Me.DataGridViewTextBoxColumn45.Width = 60
-        '
-        'subincchildmar_hopeaidval_colum
-        '
-        Me.subincchildmar_hopeaidval_colum.DataPropertyName = "hope_aid_val"
-        Me.subincchildmar_hopeaidval_colum.HeaderText = "援助額"
-        Me.subincchildmar_hopeaidval_colum.Name = "subincchildmar_hopeaidval_colum"
-        Me.subincchildmar_hopeaidval_colum.Width = 60
-        '
-        'IdDataGridViewTextBoxColumn43
-        '
-        Me.IdDataGridViewTextBoxColumn43.DataPropertyName = "id"
-        Me.IdDataGridViewTextBoxColumn43.HeaderText = "id"
-        Me.IdDataGridViewTextBoxColumn43.Name = "IdDataGridViewTextBoxColumn43"
-        Me.IdDataGridViewTextBoxColumn43.Visible = False
-        '
-        'subincchildmar_family_no_colum
-        '
-        Me.subincchildmar_family_no_colum.DataPropertyName = "family_no"
-        Me.subincchildmar_family_no_colum.HeaderText = "family_no"
-        Me.subincchildmar_family_no_colum.Name = "subincchildmar_family_no_colum"
-        Me.subincchildmar_family_no_colum.Visible = False
-        '
-        'subincchildmar_fami_pat_no_colum
-        '
-        Me.subincchildmar_fami_pat_no_colum.DataPropertyName = "fami_pat_no"
-        Me.subincchildmar_fami_pat_no_colum.HeaderText = "fami_pat_no"
-        Me.subincchildmar_fami_pat_no_colum.Name = "subincchildmar_fami_pat_no_colum"
-        Me.subincchildmar_fami_pat_no_colum.Visible = False
-        '
-        'ChildmarnoDataGridViewTextBoxColumn4
-        '
-        Me.ChildmarnoDataGridViewTextBoxColumn4.DataPropertyName = "child_mar_no"
-        Me.ChildmarnoDataGridViewTextBoxColumn4.HeaderText = "child_mar_no"
-        Me.ChildmarnoDataGridViewTextBoxColumn4.Name = "ChildmarnoDataGridViewTextBoxColumn4"
-        Me.ChildmarnoDataGridViewTextBoxColumn4.Visible = False
-        '
-        'subincchildmar_emergency_pat_no_colum
-        '
-        Me.subincchildmar_emergency_pat_no_colum.DataPropertyName = "emergency_pat_no"
-        Me.subincchildmar_emergency_pat_no_colum.HeaderText = "emergency_pat_no"
-        Me.subincchildmar_emergency_pat_no_colum.Name = "subincchildmar_emergency_pat_no_colum"
-        Me.subincchildmar_emergency_pat_no_colum.Visible = False
-        '
-        'subinc_child_mar_all_panel
-        '
-        Me.subinc_child_mar_all_panel.Controls.Add(Me.subinc_child_mar_all_label)
-        Me.subinc_child_mar_all_panel.Controls.Add(Me.subinc_child_mar_all)
-        Me.subinc_child_mar_all_panel.Location = New System.Drawing.Point(6, 172)
-        Me.subinc_child_mar_all_panel.Name = "subinc_child_mar_all_panel"
-        Me.subinc_child_mar_all_panel.Size = New System.Drawing.Size(214, 29)
-        Me.subinc_child_mar_all_panel.TabIndex = 2
-        '
-        'subinc_child_mar_all_label
-        '
-        Me.subinc_child_mar_all_label.AutoSize = True
-        Me.subinc_child_mar_all_label.Location = New System.Drawing.Point(3, 7)
-        Me.subinc_child_mar_all_label.Name = "subinc_child_mar_all_label"
-        Me.subinc_child_mar_all_label.Size = New System.Drawing.Size(110, 12)
-        Me.subinc_child_mar_all_label.TabIndex = 0
-        Me.subinc_child_mar_all_label.Text = "お子様への援助合計"
-        '
-        'subinc_child_mar_all
-        '
-        Me.subinc_child_mar_all.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Emergencypattbl3BindingSource, "help_all", True))
-        Me.subinc_child_mar_all.Location = New System.Drawing.Point(115, 3)
-        Me.subinc_child_mar_all.Name = "subinc_child_mar_all"
-        Me.subinc_child_mar_all.ReadOnly = True
-        Me.subinc_child_mar_all.Size = New System.Drawing.Size(90, 19)
-        Me.subinc_child_mar_all.TabIndex = 1
-        '
-        'emergency_tab
-        '
-        Me.emergency_tab.Controls.Add(Me.surpen_fai_group)
-        Me.emergency_tab.Controls.Add(Me.surpen_fai_end_panel)
-        Me.emergency_tab.Controls.Add(Me.bus_bene_group)
-        Me.emergency_tab.Controls.Add(Me.eme_loan_group)
-        Me.emergency_tab.Controls.Add(Me.eme_loan_end_panel)
-        Me.emergency_tab.Controls.Add(Me.eme_life_ins_group)
-        Me.emergency_tab.Controls.Add(Me.eme_damage_ins_group)
-        Me.emergency_tab.Controls.Add(Me.eme_damege_ins_end_panel)
-        Me.emergency_tab.Controls.Add(Me.eme_ins_all_panel)
-        Me.emergency_tab.Controls.Add(Me.eme_re_interd_panel)
-        Me.emergency_tab.Controls.Add(Me.eme_tmp_income_panel)
-        Me.emergency_tab.Controls.Add(Me.eme_tmp_income_end_panel)
-        Me.emergency_tab.Controls.Add(Me.eme_ano_income_panel)
-        Me.emergency_tab.Controls.Add(Me.eme_ano_income_end_panel)
-        Me.emergency_tab.Controls.Add(Me.eme_soc_ins_panel)
-        Me.emergency_tab.Controls.Add(Me.eme_tax_panel)
-        Me.emergency_tab.Controls.Add(Me.eme_tax_end_panel)
-        Me.emergency_tab.Controls.Add(Me.eme_income_all_panel)
-        Me.emergency_tab.AutoScroll = True
-        Me.emergency_tab.Location = New System.Drawing.Point(4, 22)
-        Me.emergency_tab.Name = "emergency_tab"
-        Me.emergency_tab.Size = New System.Drawing.Size(1000, 474)
-        Me.emergency_tab.TabIndex = 14
-        Me.emergency_tab.Text = "もしもの時"
-        Me.emergency_tab.UseVisualStyleBackColor = True
-        '
-        'surpen_fai_group
-        '
-        Me.surpen_fai_group.Controls.Add(Me.surpen_fai_chk)
-        Me.surpen_fai_group.Controls.Add(Me.retirement1_btn)
-        Me.surpen_fai_group.Controls.Add(Me.retirement2_btn)
-        Me.surpen_fai_group.Controls.Add(Me.surpen_fai_datalist2)
-        Me.surpen_fai_group.Controls.Add(Me.surpen_fai_datalist1)
-        Me.surpen_fai_group.Location = New System.Drawing.Point(3, 3)
-        Me.surpen_fai_group.Name = "surpen_fai_group"
-        Me.surpen_fai_group.Size = New System.Drawing.Size(975, 319)
-        Me.surpen_fai_group.TabIndex = 0
-        Me.surpen_fai_group.TabStop = False
-        Me.surpen_fai_group.Text = " 障害＆遺族厚生年金計算用 "
-        '
-        'surpen_fai_chk
-        '
-        Me.surpen_fai_chk.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Fampattblf1BindingSource, "surpen_fai_chk", True))
-        Me.surpen_fai_chk.AutoSize = True
-        Me.surpen_fai_chk.Location = New System.Drawing.Point(6, 20)
-        Me.surpen_fai_chk.Name = "surpen_fai_chk"
-        Me.surpen_fai_chk.Size = New System.Drawing.Size(65, 16)
-        Me.surpen_fai_chk.TabIndex = 0
-        Me.surpen_fai_chk.Text = "該当なし"
-        Me.surpen_fai_chk.UseVisualStyleBackColor = True
-        '
-        'retirement1_btn
-        '
-        Me.retirement1_btn.Location = New System.Drawing.Point(77, 18)
-        Me.retirement1_btn.Name = "retirement1_btn"
-        Me.retirement1_btn.Size = New System.Drawing.Size(110, 23)
-        Me.retirement1_btn.TabIndex = 1
-        Me.retirement1_btn.Text = "年金計算（本人）"
-        Me.retirement1_btn.UseVisualStyleBackColor = True
-        '
-        'retirement2_btn
-        '
-        Me.retirement2_btn.Location = New System.Drawing.Point(193, 18)
-        Me.retirement2_btn.Name = "retirement2_btn"
-        Me.retirement2_btn.Size = New System.Drawing.Size(122, 23)
-        Me.retirement2_btn.TabIndex = 2
-        Me.retirement2_btn.Text = "年金計算（配偶者）"
-        Me.retirement2_btn.UseVisualStyleBackColor = True
-        '
-        'surpen_fai_datalist2
-        '
-        Me.surpen_fai_datalist2.AllowUserToResizeRows = False
-        Me.surpen_fai_datalist2.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.surpen_fai_datalist2.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.surpenfai_fsno_colum2, Me.surpenfai_monaveearn_colum2, Me.surpenfai_inspensionage_colum2, Me.DataGridViewTextBoxColumn13, Me.DataGridViewTextBoxColumn14, Me.surpenfai_taxable_colum2, Me.DataGridViewTextBoxColumn29, Me.surpenfai_family_no_colum2, Me.surpenfai_fami_pat_no_colum2, Me.surpenfai_surpen_fai_no_colum2})
-        Me.surpen_fai_datalist2.DataSource = Me.Surpenfaitbl1BindingSource
-        Me.surpen_fai_datalist2.Location = New System.Drawing.Point(6, 45)
-        Me.surpen_fai_datalist2.Name = "surpen_fai_datalist2"
-        Me.surpen_fai_datalist2.RowTemplate.Height = 21
-        Me.surpen_fai_datalist2.Size = New System.Drawing.Size(963, 130)
-        Me.surpen_fai_datalist2.TabIndex = 3
-        '
-        'surpenfai_fsno_colum2
-        '
-        Me.surpenfai_fsno_colum2.DataPropertyName = "surpen_fai_fs_no"
-        Me.surpenfai_fsno_colum2.HeaderText = "対象者"
-        Me.surpenfai_fsno_colum2.Name = "surpenfai_fsno_colum2"
-        Me.surpenfai_fsno_colum2.Width = 60
-        '
-        'surpenfai_monaveearn_colum2
-        '
-        Me.surpenfai_monaveearn_colum2.DataPropertyName = "mon_ave_earn"
-        Me.surpenfai_monaveearn_colum2.HeaderText = "平均標準報酬月額"
-        Me.surpenfai_monaveearn_colum2.Name = "surpenfai_monaveearn_colum2"
-        Me.surpenfai_monaveearn_colum2.Width = 110
-        '
-        'surpenfai_inspensionage_colum2
-        '
-        Me.surpenfai_inspensionage_colum2.DataPropertyName = "ins_pension_age"
-        Me.surpenfai_inspensionage_colum2.HeaderText = "被保険者期間"
-        Me.surpenfai_inspensionage_colum2.Name = "surpenfai_inspensionage_colum2"
-        Me.surpenfai_inspensionage_colum2.Width = 90
-        '
-        'DataGridViewTextBoxColumn13
-        '
-        Me.DataGridViewTextBoxColumn13.DataPropertyName = "mon_ave_earn2"
-        Me.DataGridViewTextBoxColumn13.HeaderText = "平均標準報酬額"
-        Me.DataGridViewTextBoxColumn13.Name = "DataGridViewTextBoxColumn13"
-        Me.DataGridViewTextBoxColumn13.Width = 102
-        '
-        'DataGridViewTextBoxColumn14
-        '
-        Me.DataGridViewTextBoxColumn14.DataPropertyName = "ins_pension_age2"
-        Me.DataGridViewTextBoxColumn14.HeaderText = "被保険者期間2"
-        Me.DataGridViewTextBoxColumn14.Name = "DataGridViewTextBoxColumn14"
-        Me.DataGridViewTextBoxColumn14.Width = 96
-        '
-        'surpenfai_taxable_colum2
-        '
-        Me.surpenfai_taxable_colum2.DataSource = Me.YesnomstBindingSource
-        Me.surpenfai_taxable_colum2.DataPropertyName = "taxable"
-        Me.surpenfai_taxable_colum2.DisplayMember = "yesno"
-        Me.surpenfai_taxable_colum2.HeaderText = "課税"
-        Me.surpenfai_taxable_colum2.Name = "surpenfai_taxable_colum2"
-        Me.surpenfai_taxable_colum2.ValueMember = "yesno"
-        Me.surpenfai_taxable_colum2.Width = 60
-        '
-        'DataGridViewTextBoxColumn29
-        '
-        Me.DataGridViewTextBoxColumn29.DataPropertyName = "slide_rate"
-        Me.DataGridViewTextBoxColumn29.HeaderText = "スライド率"
-        Me.DataGridViewTextBoxColumn29.Name = "DataGridViewTextBoxColumn29"
-        Me.DataGridViewTextBoxColumn29.Width = 78
-        '
-        'surpenfai_family_no_colum2
-        '
-        Me.surpenfai_family_no_colum2.DataPropertyName = "family_no"
-        Me.surpenfai_family_no_colum2.HeaderText = "family_no"
-        Me.surpenfai_family_no_colum2.Name = "surpenfai_family_no_colum2"
-        Me.surpenfai_family_no_colum2.Visible = False
-        '
-        'surpenfai_fami_pat_no_colum2
-        '
-        Me.surpenfai_fami_pat_no_colum2.DataPropertyName = "fami_pat_no"
-        Me.surpenfai_fami_pat_no_colum2.HeaderText = "fami_pat_no"
-        Me.surpenfai_fami_pat_no_colum2.Name = "surpenfai_fami_pat_no_colum2"
-        Me.surpenfai_fami_pat_no_colum2.Visible = False
-        '
-        'surpenfai_surpen_fai_no_colum2
-        '
-        Me.surpenfai_surpen_fai_no_colum2.DataPropertyName = "surpen_fai_no"
-        Me.surpenfai_surpen_fai_no_colum2.HeaderText = "surpen_fai_no"
-        Me.surpenfai_surpen_fai_no_colum2.Name = "surpenfai_surpen_fai_no_colum2"
-        Me.surpenfai_surpen_fai_no_colum2.Visible = False
-        '
-        'surpen_fai_datalist1
-        '
-        Me.surpen_fai_datalist1.AllowUserToResizeRows = False
-        Me.surpen_fai_datalist1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.surpen_fai_datalist1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.surpenfai_fsno_colum1, Me.surpenfai_monaveearn_colum1, Me.surpenfai_inspension_colum1, Me.mon_ave_earn2, Me.ins_pension_age2, Me.surpenfai_taxable_colum1, Me.DataGridViewTextBoxColumn28, Me.surpenfai_family_no_colum1, Me.surpenfai_fami_pat_no_colum1, Me.surpenfai_surpen_fai_no_colum1})
-        Me.surpen_fai_datalist1.DataSource = Me.SurpenfaitblBindingSource
-        Me.surpen_fai_datalist1.Location = New System.Drawing.Point(6, 179)
-        Me.surpen_fai_datalist1.Name = "surpen_fai_datalist1"
-        Me.surpen_fai_datalist1.RowTemplate.Height = 21
-        Me.surpen_fai_datalist1.Size = New System.Drawing.Size(963, 130)
-        Me.surpen_fai_datalist1.TabIndex = 4
-        '
-        'surpenfai_fsno_colum1
-        '
-        Me.surpenfai_fsno_colum1.DataPropertyName = "surpen_fai_fs_no"
-        Me.surpenfai_fsno_colum1.HeaderText = "対象者"
-        Me.surpenfai_fsno_colum1.Name = "surpenfai_fsno_colum1"
-        Me.surpenfai_fsno_colum1.Width = 60
-        '
-        'surpenfai_monaveearn_colum1
-        '
-        Me.surpenfai_monaveearn_colum1.DataPropertyName = "mon_ave_earn"
-        Me.surpenfai_monaveearn_colum1.HeaderText = "平均標準報酬月額"
-        Me.surpenfai_monaveearn_colum1.Name = "surpenfai_monaveearn_colum1"
-        Me.surpenfai_monaveearn_colum1.Width = 110
-        '
-        'surpenfai_inspension_colum1
-        '
-        Me.surpenfai_inspension_colum1.DataPropertyName = "ins_pension_age"
-        Me.surpenfai_inspension_colum1.HeaderText = "被保険者期間"
-        Me.surpenfai_inspension_colum1.Name = "surpenfai_inspension_colum1"
-        Me.surpenfai_inspension_colum1.Width = 90
-        '
-        'mon_ave_earn2
-        '
-        Me.mon_ave_earn2.DataPropertyName = "mon_ave_earn2"
-        Me.mon_ave_earn2.HeaderText = "平均標準報酬額"
-        Me.mon_ave_earn2.Name = "mon_ave_earn2"
-        Me.mon_ave_earn2.Width = 102
-        '
-        'ins_pension_age2
-        '
-        Me.ins_pension_age2.DataPropertyName = "ins_pension_age2"
-        Me.ins_pension_age2.HeaderText = "被保険者期間2"
-        Me.ins_pension_age2.Name = "ins_pension_age2"
-        Me.ins_pension_age2.Width = 96
-        '
-        'surpenfai_taxable_colum1
-        '
-        Me.surpenfai_taxable_colum1.DataSource = Me.YesnomstBindingSource
-        Me.surpenfai_taxable_colum1.DataPropertyName = "taxable"
-        Me.surpenfai_taxable_colum1.DisplayMember = "yesno"
-        Me.surpenfai_taxable_colum1.HeaderText = "課税"
-        Me.surpenfai_taxable_colum1.Name = "surpenfai_taxable_colum1"
-        Me.surpenfai_taxable_colum1.ValueMember = "yesno"
-        Me.surpenfai_taxable_colum1.Width = 60
-        '
-        'DataGridViewTextBoxColumn28
-        '
-        Me.DataGridViewTextBoxColumn28.DataPropertyName = "slide_rate"
-        Me.DataGridViewTextBoxColumn28.HeaderText = "スライド率"
-        Me.DataGridViewTextBoxColumn28.Name = "DataGridViewTextBoxColumn28"
-        Me.DataGridViewTextBoxColumn28.Width = 78
-        '
-        'surpenfai_family_no_colum1
-        '
-        Me.surpenfai_family_no_colum1.DataPropertyName = "family_no"
-        Me.surpenfai_family_no_colum1.HeaderText = "family_no"
-        Me.surpenfai_family_no_colum1.Name = "surpenfai_family_no_colum1"
-        Me.surpenfai_family_no_colum1.Visible = False
-        '
-        'surpenfai_fami_pat_no_colum1
-        '
-        Me.surpenfai_fami_pat_no_colum1.DataPropertyName = "fami_pat_no"
-        Me.surpenfai_fami_pat_no_colum1.HeaderText = "fami_pat_no"
-        Me.surpenfai_fami_pat_no_colum1.Name = "surpenfai_fami_pat_no_colum1"
-        Me.surpenfai_fami_pat_no_colum1.Visible = False
-        '
-        'surpenfai_surpen_fai_no_colum1
-        '
-        Me.surpenfai_surpen_fai_no_colum1.DataPropertyName = "surpen_fai_no"
-        Me.surpenfai_surpen_fai_no_colum1.HeaderText = "surpen_fai_no"
-        Me.surpenfai_surpen_fai_no_colum1.Name = "surpenfai_surpen_fai_no_colum1"
-        Me.surpenfai_surpen_fai_no_colum1.Visible = False
-        '
-        'surpen_fai_end_panel
-        '
-        Me.surpen_fai_end_panel.Location = New System.Drawing.Point(3, 326)
-        Me.surpen_fai_end_panel.Name = "surpen_fai_end_panel"
-        Me.surpen_fai_end_panel.Size = New System.Drawing.Size(975, 2)
-        Me.surpen_fai_end_panel.TabIndex = 1
-        '
-        'bus_bene_group
-        '
-        Me.bus_bene_group.Controls.Add(Me.bus_bene_chk)
-        Me.bus_bene_group.Controls.Add(Me.TableLayoutPanel3)
-        Me.bus_bene_group.Controls.Add(Me.Panel130)
-        Me.bus_bene_group.Controls.Add(Me.bus_bene_panel)
-        Me.bus_bene_group.Controls.Add(Me.bus_bene_panel2)
-        Me.bus_bene_group.Location = New System.Drawing.Point(3, 332)
-        Me.bus_bene_group.Name = "bus_bene_group"
-        Me.bus_bene_group.Size = New System.Drawing.Size(975, 120)
-        Me.bus_bene_group.TabIndex = 2
-        Me.bus_bene_group.TabStop = False
-        Me.bus_bene_group.Text = " 企業手当て "
-        '
-        'bus_bene_chk
-        '
-        Me.bus_bene_chk.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Fampattblf1BindingSource, "bus_bene_chk", True))
-        Me.bus_bene_chk.AutoSize = True
-        Me.bus_bene_chk.Location = New System.Drawing.Point(6, 20)
-        Me.bus_bene_chk.Name = "bus_bene_chk"
-        Me.bus_bene_chk.Size = New System.Drawing.Size(65, 16)
-        Me.bus_bene_chk.TabIndex = 0
-        Me.bus_bene_chk.Text = "該当なし"
-        Me.bus_bene_chk.UseVisualStyleBackColor = True
-        '
-        'TableLayoutPanel3
-        '
-        Me.TableLayoutPanel3.ColumnCount = 8
-        Me.TableLayoutPanel3.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 57.0!))
-        Me.TableLayoutPanel3.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 110.0!))
-        Me.TableLayoutPanel3.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 110.0!))
-        Me.TableLayoutPanel3.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 110.0!))
-        Me.TableLayoutPanel3.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 110.0!))
-        Me.TableLayoutPanel3.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 110.0!))
-        Me.TableLayoutPanel3.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 110.0!))
-        Me.TableLayoutPanel3.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 110.0!))
-        Me.TableLayoutPanel3.Controls.Add(Me.Bus_bene_fs_no_label, 1, 0)
-        Me.TableLayoutPanel3.Controls.Add(Me.Death_retire_20_label, 2, 0)
-        Me.TableLayoutPanel3.Controls.Add(Me.Death_retire_30_label, 3, 0)
-        Me.TableLayoutPanel3.Controls.Add(Me.Death_retire_40_label, 4, 0)
-        Me.TableLayoutPanel3.Controls.Add(Me.Death_retire_50_label, 5, 0)
-        Me.TableLayoutPanel3.Controls.Add(Me.Bedrid_yea_val_label, 6, 0)
-        Me.TableLayoutPanel3.Controls.Add(Me.Bedrid_bene_year_label, 7, 0)
-        Me.TableLayoutPanel3.RowCount = 1
-        Me.TableLayoutPanel3.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 16.0!))
-        Me.TableLayoutPanel3.Location = New System.Drawing.Point(6, 38)
-        Me.TableLayoutPanel3.Name = "TableLayoutPanel3"
-        Me.TableLayoutPanel3.Size = New System.Drawing.Size(963, 16)
-        Me.TableLayoutPanel3.TabIndex = 1
-        '
-        'Bus_bene_fs_no_label
-        '
-        Me.Bus_bene_fs_no_label.AutoSize = True
-        Me.Bus_bene_fs_no_label.Location = New System.Drawing.Point(60, 2)
-        Me.Bus_bene_fs_no_label.Name = "Bus_bene_fs_no_label"
-        Me.Bus_bene_fs_no_label.Size = New System.Drawing.Size(108, 12)
-        Me.Bus_bene_fs_no_label.TabIndex = 0
-        Me.Bus_bene_fs_no_label.Text = "対象者"
-        '
-        'Death_retire_20_label
-        '
-        Me.Death_retire_20_label.AutoSize = True
-        Me.Death_retire_20_label.Location = New System.Drawing.Point(170, 2)
-        Me.Death_retire_20_label.Name = "Death_retire_20_label"
-        Me.Death_retire_20_label.Size = New System.Drawing.Size(108, 12)
-        Me.Death_retire_20_label.TabIndex = 1
-        Me.Death_retire_20_label.Text = "死亡退職金（20代）"
-        '
-        'Death_retire_30_label
-        '
-        Me.Death_retire_30_label.AutoSize = True
-        Me.Death_retire_30_label.Location = New System.Drawing.Point(280, 2)
-        Me.Death_retire_30_label.Name = "Death_retire_30_label"
-        Me.Death_retire_30_label.Size = New System.Drawing.Size(108, 12)
-        Me.Death_retire_30_label.TabIndex = 2
-        Me.Death_retire_30_label.Text = "死亡退職金（30代）"
-        '
-        'Death_retire_40_label
-        '
-        Me.Death_retire_40_label.AutoSize = True
-        Me.Death_retire_40_label.Location = New System.Drawing.Point(390, 2)
-        Me.Death_retire_40_label.Name = "Death_retire_40_label"
-        Me.Death_retire_40_label.Size = New System.Drawing.Size(108, 12)
-        Me.Death_retire_40_label.TabIndex = 3
-        Me.Death_retire_40_label.Text = "死亡退職金（40代）"
-        '
-        'Death_retire_50_label
-        '
-        Me.Death_retire_50_label.AutoSize = True
-        Me.Death_retire_50_label.Location = New System.Drawing.Point(500, 2)
-        Me.Death_retire_50_label.Name = "Death_retire_50_label"
-        Me.Death_retire_50_label.Size = New System.Drawing.Size(108, 12)
-        Me.Death_retire_50_label.TabIndex = 4
-        Me.Death_retire_50_label.Text = "死亡退職金（50代）"
-        '
-        'Bedrid_yea_val_label
-        '
-        Me.Bedrid_yea_val_label.AutoSize = True
-        Me.Bedrid_yea_val_label.Location = New System.Drawing.Point(610, 2)
-        Me.Bedrid_yea_val_label.Name = "Bedrid_yea_val_label"
-        Me.Bedrid_yea_val_label.Size = New System.Drawing.Size(108, 12)
-        Me.Bedrid_yea_val_label.TabIndex = 5
-        Me.Bedrid_yea_val_label.Text = "就業不能給付年額"
-        '
-        'Bedrid_bene_year_label
-        '
-        Me.Bedrid_bene_year_label.AutoSize = True
-        Me.Bedrid_bene_year_label.Location = New System.Drawing.Point(720, 2)
-        Me.Bedrid_bene_year_label.Name = "Bedrid_bene_year_label"
-        Me.Bedrid_bene_year_label.Size = New System.Drawing.Size(108, 12)
-        Me.Bedrid_bene_year_label.TabIndex = 6
-        Me.Bedrid_bene_year_label.Text = "給付年数"
-        '
-        'Panel130
-        '
-        Me.Panel130.Location = New System.Drawing.Point(0, 0)
-        Me.Panel130.Name = "Panel130"
-        Me.Panel130.Size = New System.Drawing.Size(1, 1)
-        Me.Panel130.TabIndex = 2
-        Me.Panel130.Visible = False
-        '
-        'bus_bene_panel
-        '
-        Me.bus_bene_panel.Controls.Add(Me.Bedrid_yea_valTextBox1)
-        Me.bus_bene_panel.Controls.Add(Me.Bus_bene_fs_noTextBox1)
-        Me.bus_bene_panel.Controls.Add(Me.Bedrid_bene_yearTextBox1)
-        Me.bus_bene_panel.Controls.Add(Me.Death_retire_50TextBox1)
-        Me.bus_bene_panel.Controls.Add(Me.Death_retire_40TextBox1)
-        Me.bus_bene_panel.Controls.Add(Me.Death_retire_30TextBox1)
-        Me.bus_bene_panel.Controls.Add(Me.Death_retire_20TextBox1)
-        Me.bus_bene_panel.Controls.Add(Me.Bedrid_bene_val_label)
-        Me.bus_bene_panel.Location = New System.Drawing.Point(6, 58)
-        Me.bus_bene_panel.Name = "bus_bene_panel"
-        Me.bus_bene_panel.Size = New System.Drawing.Size(963, 24)
-        Me.bus_bene_panel.TabIndex = 3
-        '
-        'Bedrid_yea_valTextBox1
-        '
-        Me.Bedrid_yea_valTextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BusbenetblBindingSource, "bedrid_yea_val", True))
-        Me.Bedrid_yea_valTextBox1.Location = New System.Drawing.Point(610, 2)
-        Me.Bedrid_yea_valTextBox1.Name = "Bedrid_yea_valTextBox1"
-        Me.Bedrid_yea_valTextBox1.Size = New System.Drawing.Size(100, 19)
-        Me.Bedrid_yea_valTextBox1.TabIndex = 0
-        '
-        'Bus_bene_fs_noTextBox1
-        '
-        Me.Bus_bene_fs_noTextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BusbenetblBindingSource, "bus_bene_fs_no", True))
-        Me.Bus_bene_fs_noTextBox1.Location = New System.Drawing.Point(60, 2)
-        Me.Bus_bene_fs_noTextBox1.Name = "Bus_bene_fs_noTextBox1"
-        Me.Bus_bene_fs_noTextBox1.Size = New System.Drawing.Size(100, 19)
-        Me.Bus_bene_fs_noTextBox1.TabIndex = 1
-        '
-        'Bedrid_bene_yearTextBox1
-        '
-        Me.Bedrid_bene_yearTextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BusbenetblBindingSource, "bedrid_bene_year", True))
-        Me.Bedrid_bene_yearTextBox1.Location = New System.Drawing.Point(720, 2)
-        Me.Bedrid_bene_yearTextBox1.Name = "Bedrid_bene_yearTextBox1"
-        Me.Bedrid_bene_yearTextBox1.Size = New System.Drawing.Size(100, 19)
-        Me.Bedrid_bene_yearTextBox1.TabIndex = 2
-        '
-        'Death_retire_50TextBox1
-        '
-        Me.Death_retire_50TextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BusbenetblBindingSource, "death_retire_50", True))
-        Me.Death_retire_50TextBox1.Location = New System.Drawing.Point(500, 2)
-        Me.Death_retire_50TextBox1.Name = "Death_retire_50TextBox1"
-        Me.Death_retire_50TextBox1.Size = New System.Drawing.Size(100, 19)
-        Me.Death_retire_50TextBox1.TabIndex = 3
-        '
-        'Death_retire_40TextBox1
-        '
-        Me.Death_retire_40TextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BusbenetblBindingSource, "death_retire_40", True))
-        Me.Death_retire_40TextBox1.Location = New System.Drawing.Point(390, 2)
-        Me.Death_retire_40TextBox1.Name = "Death_retire_40TextBox1"
-        Me.Death_retire_40TextBox1.Size = New System.Drawing.Size(100, 19)
-        Me.Death_retire_40TextBox1.TabIndex = 4
-        '
-        'Death_retire_30TextBox1
-        '
-        Me.Death_retire_30TextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BusbenetblBindingSource, "death_retire_30", True))
-        Me.Death_retire_30TextBox1.Location = New System.Drawing.Point(280, 2)
-        Me.Death_retire_30TextBox1.Name = "Death_retire_30TextBox1"
-        Me.Death_retire_30TextBox1.Size = New System.Drawing.Size(100, 19)
-        Me.Death_retire_30TextBox1.TabIndex = 5
-        '
-        'Death_retire_20TextBox1
-        '
-        Me.Death_retire_20TextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BusbenetblBindingSource, "death_retire_20", True))
-        Me.Death_retire_20TextBox1.Location = New System.Drawing.Point(170, 2)
-        Me.Death_retire_20TextBox1.Name = "Death_retire_20TextBox1"
-        Me.Death_retire_20TextBox1.Size = New System.Drawing.Size(100, 19)
-        Me.Death_retire_20TextBox1.TabIndex = 6
-        '
-        'Bedrid_bene_val_label
-        '
-        Me.Bedrid_bene_val_label.AutoSize = True
-        Me.Bedrid_bene_val_label.Location = New System.Drawing.Point(3, 6)
-        Me.Bedrid_bene_val_label.Name = "Bedrid_bene_val_label"
-        Me.Bedrid_bene_val_label.Size = New System.Drawing.Size(50, 12)
-        Me.Bedrid_bene_val_label.TabIndex = 7
-        Me.Bedrid_bene_val_label.Text = "本人"
-        '
-        'bus_bene_panel2
-        '
-        Me.bus_bene_panel2.Controls.Add(Me.Bedrid_yea_yearTextBox2)
-        Me.bus_bene_panel2.Controls.Add(Me.Death_retire_50TextBox2)
-        Me.bus_bene_panel2.Controls.Add(Me.Death_retire_40TextBox2)
-        Me.bus_bene_panel2.Controls.Add(Me.Death_retire_30TextBox2)
-        Me.bus_bene_panel2.Controls.Add(Me.Bedrid_yea_valTextBox2)
-        Me.bus_bene_panel2.Controls.Add(Me.Death_retire_20TextBox2)
-        Me.bus_bene_panel2.Controls.Add(Me.Bus_bene_fs_noTextBox2)
-        Me.bus_bene_panel2.Controls.Add(Me.Bedrid_bene_val_label2)
-        Me.bus_bene_panel2.Location = New System.Drawing.Point(6, 86)
-        Me.bus_bene_panel2.Name = "bus_bene_panel2"
-        Me.bus_bene_panel2.Size = New System.Drawing.Size(963, 24)
-        Me.bus_bene_panel2.TabIndex = 4
-        '
-        'Bedrid_yea_yearTextBox2
-        '
-        Me.Bedrid_yea_yearTextBox2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Busbenetbl1BindingSource, "bedrid_bene_year", True))
-        Me.Bedrid_yea_yearTextBox2.Location = New System.Drawing.Point(720, 2)
-        Me.Bedrid_yea_yearTextBox2.Name = "Bedrid_yea_yearTextBox2"
-        Me.Bedrid_yea_yearTextBox2.Size = New System.Drawing.Size(100, 19)
-        Me.Bedrid_yea_yearTextBox2.TabIndex = 0
-        '
-        'Death_retire_50TextBox2
-        '
-        Me.Death_retire_50TextBox2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Busbenetbl1BindingSource, "death_retire_50", True))
-        Me.Death_retire_50TextBox2.Location = New System.Drawing.Point(500, 2)
-        Me.Death_retire_50TextBox2.Name = "Death_retire_50TextBox2"
-        Me.Death_retire_50TextBox2.Size = New System.Drawing.Size(100, 19)
-        Me.Death_retire_50TextBox2.TabIndex = 1
-        '
-        'Death_retire_40TextBox2
-        '
-        Me.Death_retire_40TextBox2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Busbenetbl1BindingSource, "death_retire_40", True))
-        Me.Death_retire_40TextBox2.Location = New System.Drawing.Point(390, 2)
-        Me.Death_retire_40TextBox2.Name = "Death_retire_40TextBox2"
-        Me.Death_retire_40TextBox2.Size = New System.Drawing.Size(100, 19)
-        Me.Death_retire_40TextBox2.TabIndex = 2
-        '
-        'Death_retire_30TextBox2
-        '
-        Me.Death_retire_30TextBox2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Busbenetbl1BindingSource, "death_retire_30", True))
-        Me.Death_retire_30TextBox2.Location = New System.Drawing.Point(280, 2)
-        Me.Death_retire_30TextBox2.Name = "Death_retire_30TextBox2"
-        Me.Death_retire_30TextBox2.Size = New System.Drawing.Size(100, 19)
-        Me.Death_retire_30TextBox2.TabIndex = 3
-        '
-        'Bedrid_yea_valTextBox2
-        '
-        Me.Bedrid_yea_valTextBox2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Busbenetbl1BindingSource, "bedrid_yea_val", True))
-        Me.Bedrid_yea_valTextBox2.Location = New System.Drawing.Point(610, 2)
-        Me.Bedrid_yea_valTextBox2.Name = "Bedrid_yea_valTextBox2"
-        Me.Bedrid_yea_valTextBox2.Size = New System.Drawing.Size(100, 19)
-        Me.Bedrid_yea_valTextBox2.TabIndex = 4
-        '
-        'Death_retire_20TextBox2
-        '
-        Me.Death_retire_20TextBox2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Busbenetbl1BindingSource, "death_retire_20", True))
-        Me.Death_retire_20TextBox2.Location = New System.Drawing.Point(170, 2)
-        Me.Death_retire_20TextBox2.Name = "Death_retire_20TextBox2"
-        Me.Death_retire_20TextBox2.Size = New System.Drawing.Size(100, 19)
-        Me.Death_retire_20TextBox2.TabIndex = 5
-        '
-        'Bus_bene_fs_noTextBox2
-        '
-        Me.Bus_bene_fs_noTextBox2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Busbenetbl1BindingSource, "bus_bene_fs_no", True))
-        Me.Bus_bene_fs_noTextBox2.Location = New System.Drawing.Point(60, 2)
-        Me.Bus_bene_fs_noTextBox2.Name = "Bus_bene_fs_noTextBox2"
-        Me.Bus_bene_fs_noTextBox2.Size = New System.Drawing.Size(100, 19)
-        Me.Bus_bene_fs_noTextBox2.TabIndex = 6
-        '
-        'Bedrid_bene_val_label2
-        '
-        Me.Bedrid_bene_val_label2.AutoSize = True
-        Me.Bedrid_bene_val_label2.Location = New System.Drawing.Point(3, 6)
-        Me.Bedrid_bene_val_label2.Name = "Bedrid_bene_val_label2"
-        Me.Bedrid_bene_val_label2.Size = New System.Drawing.Size(50, 12)
-        Me.Bedrid_bene_val_label2.TabIndex = 7
-        Me.Bedrid_bene_val_label2.Text = "配偶者"
-        '
-        'eme_loan_group
-        '
-        Me.eme_loan_group.Controls.Add(Me.eme_loan_chk)
-        Me.eme_loan_group.Controls.Add(Me.eme_loan_text)
-        Me.eme_loan_group.Controls.Add(Me.eme_loan_datalist)
-        Me.eme_loan_group.Location = New System.Drawing.Point(3, 456)
-        Me.eme_loan_group.Name = "eme_loan_group"
-        Me.eme_loan_group.Size = New System.Drawing.Size(975, 181)
-        Me.eme_loan_group.TabIndex = 3
-        Me.eme_loan_group.TabStop = False
-        Me.eme_loan_group.Text = " 住宅ローン以外のローン "
-        '
-        'eme_loan_chk
-        '
-        Me.eme_loan_chk.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Fampattblf1BindingSource, "eme_loan_chk", True))
-        Me.eme_loan_chk.AutoSize = True
-        Me.eme_loan_chk.Location = New System.Drawing.Point(6, 20)
-        Me.eme_loan_chk.Name = "eme_loan_chk"
-        Me.eme_loan_chk.Size = New System.Drawing.Size(65, 16)
-        Me.eme_loan_chk.TabIndex = 0
-        Me.eme_loan_chk.Text = "該当なし"
-        Me.eme_loan_chk.UseVisualStyleBackColor = True
-        '
-        'eme_loan_text
-        '
-        Me.eme_loan_text.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Fampattblf1BindingSource, "eme_loan_all", True))
-        Me.eme_loan_text.Location = New System.Drawing.Point(77, 18)
-        Me.eme_loan_text.Name = "eme_loan_text"
-        Me.eme_loan_text.ReadOnly = True
-        Me.eme_loan_text.Size = New System.Drawing.Size(90, 19)
-        Me.eme_loan_text.TabIndex = 1
-        '
-        'eme_loan_datalist
-        '
-        Me.eme_loan_datalist.AllowUserToResizeRows = False
-        Me.eme_loan_datalist.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.eme_loan_datalist.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.emeloan_mno_colum, Me.emeloan_nominee_colum, Me.emeloan_originalloan_colum, Me.emeloan_lender_colum, Me.repayment_mno, Me.emeloan_borrowrate_colum, Me.emeloan_repaystart_colum, Me.emeloan_repayend_colum, Me.emeloan_annualpay_colum, Me.emeloan_selshouldselmno_colum, Me.emeloan_sposhouldselmno_colum, Me.emeloan_selincapselmno_colum, Me.emeloan_spoincapselmno_colum, Me.IdDataGridViewTextBoxColumn20, Me.emeloan_family_no_colum, Me.emeloan_fami_pat_no_colum, Me.EmeloannoDataGridViewTextBoxColumn})
-        Me.eme_loan_datalist.DataSource = Me.EmeloantblBindingSource
-        Me.eme_loan_datalist.Location = New System.Drawing.Point(6, 41)
-        Me.eme_loan_datalist.Name = "eme_loan_datalist"
-        Me.eme_loan_datalist.RowTemplate.Height = 21
-        Me.eme_loan_datalist.Size = New System.Drawing.Size(963, 130)
-        Me.eme_loan_datalist.TabIndex = 2
-        '
-        'emeloan_mno_colum
-        '
-        Me.emeloan_mno_colum.DataPropertyName = "loan_mno"
-        Me.emeloan_mno_colum.HeaderText = "ローン種類"
-        Me.emeloan_mno_colum.Name = "emeloan_mno_colum"
-        Me.emeloan_mno_colum.Width = 78
-        '
-        'emeloan_nominee_colum
-        '
-        Me.emeloan_nominee_colum.DataPropertyName = "nominee"
-        Me.emeloan_nominee_colum.HeaderText = "名義"
-        Me.emeloan_nominee_colum.Name = "emeloan_nominee_colum"
-        Me.emeloan_nominee_colum.Width = 60
-        '
-        'emeloan_originalloan_colum
-        '
-        Me.emeloan_originalloan_colum.DataPropertyName = "original_loan"
-        Me.emeloan_originalloan_colum.HeaderText = "借入額"
-        Me.emeloan_originalloan_colum.Name = "emeloan_originalloan_colum"
-        Me.emeloan_originalloan_colum.Width = 60
-        '
-        'emeloan_lender_colum
-        '
-        Me.emeloan_lender_colum.DataPropertyName = "lender"
-        Me.emeloan_lender_colum.HeaderText = "借入先"
-        Me.emeloan_lender_colum.Name = "emeloan_lender_colum"
-        Me.emeloan_lender_colum.Width = 60
-        '
-        'repayment_mno
-        '
-        Me.repayment_mno.DataSource = Me.RepaymentmstBindingSource
-        Me.repayment_mno.DataPropertyName = "repayment_mno"
-        Me.repayment_mno.DisplayMember = "repayment"
-        Me.repayment_mno.HeaderText = "返済方法"
-        Me.repayment_mno.Name = "repayment_mno"
-        Me.repayment_mno.ValueMember = "repayment"
-        Me.repayment_mno.Width = 66
-        '
-        'emeloan_borrowrate_colum
-        '
-        Me.emeloan_borrowrate_colum.DataPropertyName = "borrow_rate"
-        Me.emeloan_borrowrate_colum.HeaderText = "金利"
-        Me.emeloan_borrowrate_colum.Name = "emeloan_borrowrate_colum"
-        Me.emeloan_borrowrate_colum.Width = 60
-        '
-        'emeloan_repaystart_colum
-        '
-        Me.emeloan_repaystart_colum.DataPropertyName = "repay_start"
-        Me.emeloan_repaystart_colum.HeaderText = "返済開始"
-        Me.emeloan_repaystart_colum.Name = "emeloan_repaystart_colum"
-        Me.emeloan_repaystart_colum.Width = 66
-        '
-        'emeloan_repayend_colum
-        '
-        Me.emeloan_repayend_colum.DataPropertyName = "repay_end"
-        Me.emeloan_repayend_colum.HeaderText = "返済終了"
-        Me.emeloan_repayend_colum.Name = "emeloan_repayend_colum"
-        Me.emeloan_repayend_colum.Width = 66
-        '
-        'emeloan_annualpay_colum
-        '
-        Me.emeloan_annualpay_colum.DataPropertyName = "annual_pay"
-        Me.emeloan_annualpay_colum.HeaderText = "年間返済額"
-        Me.emeloan_annualpay_colum.Name = "emeloan_annualpay_colum"
-        Me.emeloan_annualpay_colum.Width = 78
-        '
-        'emeloan_selshouldselmno_colum
-        '
-        Me.emeloan_selshouldselmno_colum.DataSource = Me.IfselmstBindingSource
-        Me.emeloan_selshouldselmno_colum.DataPropertyName = "sel_should_sel_mno"
-        Me.emeloan_selshouldselmno_colum.DisplayMember = "if_sel_name"
-        Me.emeloan_selshouldselmno_colum.HeaderText = "本万が一"
-        Me.emeloan_selshouldselmno_colum.Name = "emeloan_selshouldselmno_colum"
-        Me.emeloan_selshouldselmno_colum.ValueMember = "if_sel_name"
-        Me.emeloan_selshouldselmno_colum.Width = 66
-        '
         'emeloan_sposhouldselmno_colum
         '
         Me.emeloan_sposhouldselmno_colum.DataSource = Me.IfselmstBindingSource
@@ -3590,6 +2572,116 @@ Partial Class Form1
         Me.fund_transfer_tab.TabIndex = 16
         Me.fund_transfer_tab.Text = "資金移動"
         Me.fund_transfer_tab.UseVisualStyleBackColor = True
+        '
+        'last_up_date_text
+        '
+        Me.last_up_date_text.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Fampattblf1BindingSource, "update_date", True))
+        Me.last_up_date_text.Location = New System.Drawing.Point(94, 52)
+        Me.last_up_date_text.Name = "last_up_date_text"
+        Me.last_up_date_text.ReadOnly = True
+        Me.last_up_date_text.Size = New System.Drawing.Size(80, 19)
+        Me.last_up_date_text.TabIndex = 1
+        '
+        'base_date_text
+        '
+        Me.base_date_text.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Fampattblf1BindingSource, "base_date", True))
+        Me.base_date_text.Location = New System.Drawing.Point(8, 52)
+        Me.base_date_text.Name = "base_date_text"
+        Me.base_date_text.ReadOnly = True
+        Me.base_date_text.Size = New System.Drawing.Size(80, 19)
+        Me.base_date_text.TabIndex = 2
+        '
+        'closing_month
+        '
+        Me.closing_month.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Fampattblf1BindingSource, "closing_month", True))
+        Me.closing_month.Location = New System.Drawing.Point(180, 52)
+        Me.closing_month.Name = "closing_month"
+        Me.closing_month.Size = New System.Drawing.Size(40, 19)
+        Me.closing_month.TabIndex = 3
+        '
+        'lifeplan_income_text
+        '
+        Me.lifeplan_income_text.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Fampattblf1BindingSource, "all_income", True))
+        Me.lifeplan_income_text.Location = New System.Drawing.Point(226, 52)
+        Me.lifeplan_income_text.Name = "lifeplan_income_text"
+        Me.lifeplan_income_text.ReadOnly = True
+        Me.lifeplan_income_text.Size = New System.Drawing.Size(90, 19)
+        Me.lifeplan_income_text.TabIndex = 4
+        '
+        'lifeplan_pay_text
+        '
+        Me.lifeplan_pay_text.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Fampattblf1BindingSource, "all_pay", True))
+        Me.lifeplan_pay_text.Location = New System.Drawing.Point(322, 52)
+        Me.lifeplan_pay_text.Name = "lifeplan_pay_text"
+        Me.lifeplan_pay_text.ReadOnly = True
+        Me.lifeplan_pay_text.Size = New System.Drawing.Size(90, 19)
+        Me.lifeplan_pay_text.TabIndex = 5
+        '
+        'back_menu_btn
+        '
+        Me.back_menu_btn.Location = New System.Drawing.Point(893, 28)
+        Me.back_menu_btn.Name = "back_menu_btn"
+        Me.back_menu_btn.Size = New System.Drawing.Size(116, 40)
+        Me.back_menu_btn.TabIndex = 6
+        Me.back_menu_btn.Text = "リストに戻る"
+        Me.back_menu_btn.UseVisualStyleBackColor = True
+        '
+        'name_fam7
+        '
+        Me.name_fam7.AutoSize = True
+        Me.name_fam7.Location = New System.Drawing.Point(776, 32)
+        Me.name_fam7.Name = "name_fam7"
+        Me.name_fam7.Size = New System.Drawing.Size(95, 12)
+        Me.name_fam7.TabIndex = 7
+        '
+        'pic_fam7
+        '
+        Me.pic_fam7.Location = New System.Drawing.Point(758, 30)
+        Me.pic_fam7.Name = "pic_fam7"
+        Me.pic_fam7.Size = New System.Drawing.Size(16, 16)
+        Me.pic_fam7.TabIndex = 8
+        Me.pic_fam7.TabStop = False
+        '
+        'name_fam6
+        '
+        Me.name_fam6.AutoSize = True
+        Me.name_fam6.Location = New System.Drawing.Point(651, 32)
+        Me.name_fam6.Name = "name_fam6"
+        Me.name_fam6.Size = New System.Drawing.Size(95, 12)
+        Me.name_fam6.TabIndex = 9
+        '
+        'pic_fam6
+        '
+        Me.pic_fam6.Location = New System.Drawing.Point(633, 30)
+        Me.pic_fam6.Name = "pic_fam6"
+        Me.pic_fam6.Size = New System.Drawing.Size(16, 16)
+        Me.pic_fam6.TabIndex = 10
+        Me.pic_fam6.TabStop = False
+        '
+        'name_fam5
+        '
+        Me.name_fam5.AutoSize = True
+        Me.name_fam5.Location = New System.Drawing.Point(526, 32)
+        Me.name_fam5.Name = "name_fam5"
+        Me.name_fam5.Size = New System.Drawing.Size(95, 12)
+        Me.name_fam5.TabIndex = 11
+        '
+        'pic_fam5
+        '
+        Me.pic_fam5.Location = New System.Drawing.Point(508, 30)
+        Me.pic_fam5.Name = "pic_fam5"
+        Me.pic_fam5.Size = New System.Drawing.Size(16, 16)
+        Me.pic_fam5.TabIndex = 12
+        Me.pic_fam5.TabStop = False
+        '
+        'Cover_btn
+        '
+        Me.Cover_btn.Location = New System.Drawing.Point(110, 632)
+        Me.Cover_btn.Name = "Cover_btn"
+        Me.Cover_btn.Size = New System.Drawing.Size(100, 45)
+        Me.Cover_btn.TabIndex = 13
+        Me.Cover_btn.Text = "表紙"
+        Me.Cover_btn.UseVisualStyleBackColor = True
         '
         'help_panel
         '
@@ -9006,6 +8098,195 @@ Partial Class Form1
         'Eme_chi_edu_tbl3_4TableAdapter
         '
         Me.Eme_chi_edu_tbl3_4TableAdapter.ClearBeforeFill = True
+        '
+        'Eme_chi_edu_tbl3_5TableAdapter
+        '
+        Me.Eme_chi_edu_tbl3_5TableAdapter.ClearBeforeFill = True
+        '
+        'Eme_chi_edu_tbl3_6TableAdapter
+        '
+        Me.Eme_chi_edu_tbl3_6TableAdapter.ClearBeforeFill = True
+        '
+        'Eme_chi_edu_tbl3_7TableAdapter
+        '
+        Me.Eme_chi_edu_tbl3_7TableAdapter.ClearBeforeFill = True
+        '
+        'Eme_chi_edu_tbl3_8TableAdapter
+        '
+        Me.Eme_chi_edu_tbl3_8TableAdapter.ClearBeforeFill = True
+        '
+        'MoneyDataSet
+        '
+        Me.MoneyDataSet.DataSetName = "moneyDataSet"
+        Me.MoneyDataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'TableAdapterManager
+        '
+        Me.TableAdapterManager.all_income_tblTableAdapter = Me.All_income_tblTableAdapter
+        Me.TableAdapterManager.ano_imcome_tblTableAdapter = Me.Ano_imcome_tblTableAdapter
+        Me.TableAdapterManager.arrd_found_tblTableAdapter = Me.Arrd_found_tblTableAdapter
+        Me.TableAdapterManager.arrd_found_tbl1TableAdapter = Me.Arrd_found_tbl1TableAdapter
+        Me.TableAdapterManager.arrd_found_tbl2TableAdapter = Me.Arrd_found_tbl2TableAdapter
+        Me.TableAdapterManager.arrd_found_tbl3TableAdapter = Me.Arrd_found_tbl3TableAdapter
+        Me.TableAdapterManager.bus_bene_tblTableAdapter = Me.Bus_bene_tblTableAdapter
+        Me.TableAdapterManager.bus_bene_tbl1TableAdapter = Me.Bus_bene_tbl1TableAdapter
+        Me.TableAdapterManager.child_edu_tbl1TableAdapter = Me.Child_edu_tbl1TableAdapter
+        Me.TableAdapterManager.child_edu_tbl2TableAdapter = Me.Child_edu_tbl2TableAdapter
+        Me.TableAdapterManager.child_edu_tbl3TableAdapter = Me.Child_edu_tbl3TableAdapter
+        Me.TableAdapterManager.child_edu_tbl4TableAdapter = Me.Child_edu_tbl4TableAdapter
+        Me.TableAdapterManager.child_edu_tbl5TableAdapter = Me.Child_edu_tbl5TableAdapter
+        Me.TableAdapterManager.child_edu_tbl6TableAdapter = Me.Child_edu_tbl6TableAdapter
+        Me.TableAdapterManager.child_edu_tbl7TableAdapter = Me.Child_edu_tbl7TableAdapter
+        Me.TableAdapterManager.child_edu_tbl8TableAdapter = Me.Child_edu_tbl8TableAdapter
+        Me.TableAdapterManager.child_mar_tblTableAdapter = Me.Child_mar_tblTableAdapter
+        Me.TableAdapterManager.damage_ins_tblTableAdapter = Me.Damage_ins_tblTableAdapter
+        Me.TableAdapterManager.durable_goods_tblTableAdapter = Me.Durable_goods_tblTableAdapter
+        Me.TableAdapterManager.eme_ano_income_tblTableAdapter = Me.Eme_ano_income_tblTableAdapter
+        Me.TableAdapterManager.eme_chi_edu_tbl1_1TableAdapter = Me.Eme_chi_edu_tbl1_1TableAdapter
+        Me.TableAdapterManager.eme_chi_edu_tbl1_2TableAdapter = Me.Eme_chi_edu_tbl1_2TableAdapter
+        Me.TableAdapterManager.eme_chi_edu_tbl1_3TableAdapter = Me.Eme_chi_edu_tbl1_3TableAdapter
+        Me.TableAdapterManager.eme_chi_edu_tbl1_4TableAdapter = Me.Eme_chi_edu_tbl1_4TableAdapter
+        Me.TableAdapterManager.eme_chi_edu_tbl1_5TableAdapter = Me.Eme_chi_edu_tbl1_5TableAdapter
+        Me.TableAdapterManager.eme_chi_edu_tbl1_6TableAdapter = Me.Eme_chi_edu_tbl1_6TableAdapter
+        Me.TableAdapterManager.eme_chi_edu_tbl1_7TableAdapter = Me.Eme_chi_edu_tbl1_7TableAdapter
+        Me.TableAdapterManager.eme_chi_edu_tbl1_8TableAdapter = Me.Eme_chi_edu_tbl1_8TableAdapter
+        Me.TableAdapterManager.eme_chi_edu_tbl2_1TableAdapter = Me.Eme_chi_edu_tbl2_1TableAdapter
+        Me.TableAdapterManager.eme_chi_edu_tbl2_2TableAdapter = Me.Eme_chi_edu_tbl2_2TableAdapter
+        Me.TableAdapterManager.eme_chi_edu_tbl2_3TableAdapter = Me.Eme_chi_edu_tbl2_3TableAdapter
+        Me.TableAdapterManager.eme_chi_edu_tbl2_4TableAdapter = Me.Eme_chi_edu_tbl2_4TableAdapter
+        Me.TableAdapterManager.eme_chi_edu_tbl2_5TableAdapter = Me.Eme_chi_edu_tbl2_5TableAdapter
+        Me.TableAdapterManager.eme_chi_edu_tbl2_6TableAdapter = Me.Eme_chi_edu_tbl2_6TableAdapter
+        Me.TableAdapterManager.eme_chi_edu_tbl2_7TableAdapter = Me.Eme_chi_edu_tbl2_7TableAdapter
+        Me.TableAdapterManager.eme_chi_edu_tbl2_8TableAdapter = Me.Eme_chi_edu_tbl2_8TableAdapter
+        Me.TableAdapterManager.eme_chi_edu_tbl3_1TableAdapter = Me.Eme_chi_edu_tbl3_1TableAdapter
+        Me.TableAdapterManager.eme_chi_edu_tbl3_2TableAdapter = Me.Eme_chi_edu_tbl3_2TableAdapter
+        Me.TableAdapterManager.eme_chi_edu_tbl3_3TableAdapter = Me.Eme_chi_edu_tbl3_3TableAdapter
+        Me.TableAdapterManager.eme_chi_edu_tbl3_4TableAdapter = Me.Eme_chi_edu_tbl3_4TableAdapter
+        Me.TableAdapterManager.eme_chi_edu_tbl3_5TableAdapter = Me.Eme_chi_edu_tbl3_5TableAdapter
+        Me.TableAdapterManager.eme_chi_edu_tbl3_6TableAdapter = Me.Eme_chi_edu_tbl3_6TableAdapter
+        Me.TableAdapterManager.eme_chi_edu_tbl3_7TableAdapter = Me.Eme_chi_edu_tbl3_7TableAdapter
+        Me.TableAdapterManager.eme_chi_edu_tbl3_8TableAdapter = Me.Eme_chi_edu_tbl3_8TableAdapter
+        Me.TableAdapterManager.eme_chi_edu_tbl4_1TableAdapter = Me.Eme_chi_edu_tbl4_1TableAdapter
+        Me.TableAdapterManager.eme_chi_edu_tbl4_2TableAdapter = Me.Eme_chi_edu_tbl4_2TableAdapter
+        Me.TableAdapterManager.eme_chi_edu_tbl4_3TableAdapter = Me.Eme_chi_edu_tbl4_3TableAdapter
+        Me.TableAdapterManager.eme_chi_edu_tbl4_4TableAdapter = Me.Eme_chi_edu_tbl4_4TableAdapter
+        Me.TableAdapterManager.eme_chi_edu_tbl4_5TableAdapter = Me.Eme_chi_edu_tbl4_5TableAdapter
+        Me.TableAdapterManager.eme_chi_edu_tbl4_6TableAdapter = Me.Eme_chi_edu_tbl4_6TableAdapter
+        Me.TableAdapterManager.eme_chi_edu_tbl4_7TableAdapter = Me.Eme_chi_edu_tbl4_7TableAdapter
+        Me.TableAdapterManager.eme_chi_edu_tbl4_8TableAdapter = Me.Eme_chi_edu_tbl4_8TableAdapter
+        Me.TableAdapterManager.eme_chi_mar_tblTableAdapter = Me.Eme_chi_mar_tblTableAdapter
+        Me.TableAdapterManager.eme_chi_mar_tbl1TableAdapter = Me.Eme_chi_mar_tbl1TableAdapter
+        Me.TableAdapterManager.eme_chi_mar_tbl2TableAdapter = Me.Eme_chi_mar_tbl2TableAdapter
+        Me.TableAdapterManager.eme_chi_mar_tbl3TableAdapter = Me.Eme_chi_mar_tbl3TableAdapter
+        Me.TableAdapterManager.eme_damage_ins_tblTableAdapter = Me.Eme_damage_ins_tblTableAdapter
+        Me.TableAdapterManager.eme_dura_goods_tblTableAdapter = Me.Eme_dura_goods_tblTableAdapter
+        Me.TableAdapterManager.eme_dura_goods_tbl1TableAdapter = Me.Eme_dura_goods_tbl1TableAdapter
+        Me.TableAdapterManager.eme_dura_goods_tbl2TableAdapter = Me.Eme_dura_goods_tbl2TableAdapter
+        Me.TableAdapterManager.eme_dura_goods_tbl3TableAdapter = Me.Eme_dura_goods_tbl3TableAdapter
+        Me.TableAdapterManager.eme_house_tblTableAdapter = Me.Eme_house_tblTableAdapter
+        Me.TableAdapterManager.eme_house_tbl1TableAdapter = Me.Eme_house_tbl1TableAdapter
+        Me.TableAdapterManager.eme_house_tbl2TableAdapter = Me.Eme_house_tbl2TableAdapter
+        Me.TableAdapterManager.eme_house_tbl3TableAdapter = Me.Eme_house_tbl3TableAdapter
+        Me.TableAdapterManager.eme_leisure_tblTableAdapter = Me.Eme_leisure_tblTableAdapter
+        Me.TableAdapterManager.eme_leisure_tbl1TableAdapter = Me.Eme_leisure_tbl1TableAdapter
+        Me.TableAdapterManager.eme_leisure_tbl2TableAdapter = Me.Eme_leisure_tbl2TableAdapter
+        Me.TableAdapterManager.eme_leisure_tbl3TableAdapter = Me.Eme_leisure_tbl3TableAdapter
+        Me.TableAdapterManager.eme_life_ins_tblTableAdapter = Me.Eme_life_ins_tblTableAdapter
+        Me.TableAdapterManager.eme_loan_tblTableAdapter = Me.Eme_loan_tblTableAdapter
+        Me.TableAdapterManager.eme_re_interd_tblTableAdapter = Me.Eme_re_interd_tblTableAdapter
+        Me.TableAdapterManager.eme_second_life_tblTableAdapter = Me.Eme_second_life_tblTableAdapter
+        Me.TableAdapterManager.eme_second_life_tbl1TableAdapter = Me.Eme_second_life_tbl1TableAdapter
+        Me.TableAdapterManager.eme_second_life_tbl2TableAdapter = Me.Eme_second_life_tbl2TableAdapter
+        Me.TableAdapterManager.eme_second_life_tbl3TableAdapter = Me.Eme_second_life_tbl3TableAdapter
+        Me.TableAdapterManager.eme_soc_ins_tblTableAdapter = Me.Eme_soc_ins_tblTableAdapter
+        Me.TableAdapterManager.eme_tax_tblTableAdapter = Me.Eme_tax_tblTableAdapter
+        Me.TableAdapterManager.eme_tmp_income_tblTableAdapter = Me.Eme_tmp_income_tblTableAdapter
+        Me.TableAdapterManager.emergency_pat_tblTableAdapter = Me.Emergency_pat_tblTableAdapter
+        Me.TableAdapterManager.emergency_pat_tbl1TableAdapter = Me.Emergency_pat_tbl1TableAdapter
+        Me.TableAdapterManager.emergency_pat_tbl2TableAdapter = Me.Emergency_pat_tbl2TableAdapter
+        Me.TableAdapterManager.emergency_pat_tbl3TableAdapter = Me.Emergency_pat_tbl3TableAdapter
+        Me.TableAdapterManager.fam_pat_tblTableAdapter = Me.Fam_pat_tblTableAdapter
+        Me.TableAdapterManager.fam_stru_tblTableAdapter = Me.Fam_stru_tblTableAdapter
+        Me.TableAdapterManager.fin_asset_tblTableAdapter = Me.Fin_asset_tblTableAdapter
+        Me.TableAdapterManager.house_tblTableAdapter = Me.House_tblTableAdapter
+        Me.TableAdapterManager.leisure_tblTableAdapter = Me.Leisure_tblTableAdapter
+        Me.TableAdapterManager.life_ins_tblTableAdapter = Me.Life_ins_tblTableAdapter
+        Me.TableAdapterManager.loan_tblTableAdapter = Me.Loan_tblTableAdapter
+        Me.TableAdapterManager.oth_income_tblTableAdapter = Me.Oth_income_tblTableAdapter
+        Me.TableAdapterManager.payment_tblTableAdapter = Me.Payment_tblTableAdapter
+        Me.TableAdapterManager.re_interd_tblTableAdapter = Me.Re_interd_tblTableAdapter
+        Me.TableAdapterManager.real_estate_tblTableAdapter = Me.Real_estate_tblTableAdapter
+        Me.TableAdapterManager.second_life_tblTableAdapter = Me.Second_life_tblTableAdapter
+        Me.TableAdapterManager.soc_ins_tblTableAdapter = Me.Soc_ins_tblTableAdapter
+        Me.TableAdapterManager.surpen_fai_tblTableAdapter = Me.Surpen_fai_tblTableAdapter
+        Me.TableAdapterManager.surpen_fai_tbl1TableAdapter = Me.Surpen_fai_tbl1TableAdapter
+        Me.TableAdapterManager.tax_tblTableAdapter = Me.Tax_tblTableAdapter
+        Me.TableAdapterManager.tmp_imcome_tblTableAdapter = Me.Tmp_imcome_tblTableAdapter
+        Me.TableAdapterManager.UpdateOrder = MONEY_BALANCE_PLANNING.moneyDataSetTableAdapters.TableAdapterManager.UpdateOrderOption.InsertUpdateDelete
+        '
+        'Fam_stru_tblTableAdapter
+        '
+        Me.Fam_stru_tblTableAdapter.ClearBeforeFill = True
+        '
+        'Increase_budget_pay_tblTableAdapter
+        '
+        Me.Increase_budget_pay_tblTableAdapter.ClearBeforeFill = True
+        '
+        'Edu_mstTableAdapter
+        '
+        Me.Edu_mstTableAdapter.ClearBeforeFill = True
+        '
+        'Child_edu_tblTableAdapter
+        '
+        Me.Child_edu_tblTableAdapter.ClearBeforeFill = True
+        '
+        'Child_edu_tbl3BindingSource
+        '
+        Me.Child_edu_tbl3BindingSource.DataMember = "child_edu_tbl3"
+        Me.Child_edu_tbl3BindingSource.DataSource = Me.MoneyDataSet
+        '
+        'Child_edu_tbl3TableAdapter
+        '
+        Me.Child_edu_tbl3TableAdapter.ClearBeforeFill = True
+        '
+        'Child_edu_tbl4BindingSource
+        '
+        Me.Child_edu_tbl4BindingSource.DataMember = "child_edu_tbl4"
+        Me.Child_edu_tbl4BindingSource.DataSource = Me.MoneyDataSet
+        '
+        'Child_edu_tbl4TableAdapter
+        '
+        Me.Child_edu_tbl4TableAdapter.ClearBeforeFill = True
+        '
+        'Fam_pat_tblTableAdapter
+        '
+        Me.Fam_pat_tblTableAdapter.ClearBeforeFill = True
+        '
+        'Child_edu_tbl1TableAdapter
+        '
+        Me.Child_edu_tbl1TableAdapter.ClearBeforeFill = True
+        '
+        'Child_edu_tbl1BindingSource
+        '
+        Me.Child_edu_tbl1BindingSource.DataMember = "child_edu_tbl1"
+        Me.Child_edu_tbl1BindingSource.DataSource = Me.MoneyDataSet
+        '
+        'Eme_chi_edu_tblTableAdapter
+        '
+        Me.Eme_chi_edu_tblTableAdapter.ClearBeforeFill = True
+        '
+        'Eme_chi_edu_tbl4_6BindingSource
+        '
+        Me.Eme_chi_edu_tbl4_6BindingSource.DataMember = "eme_chi_edu_tbl4_6"
+        Me.Eme_chi_edu_tbl4_6BindingSource.DataSource = Me.MoneyDataSet
+        '
+        'Eme_chi_edu_tbl4_6TableAdapter
+        '
+        Me.Eme_chi_edu_tbl4_6TableAdapter.ClearBeforeFill = True
+        '
+        'Fin_asset_tbl1TableAdapter
+        '
+        Me.Fin_asset_tbl1TableAdapter.ClearBeforeFill = True
     End Sub
 
 End Class

@@ -1,0 +1,30 @@
+''' <summary>
+''' J10: Form2 の「編集」は家族番号とパターン番号を入れて Form1 を開く。Load はプロフィールのタブを埋め、
+''' 家族のアイコンを出す。
+''' </summary>
+Public Class Form1Tests
+
+    <Fact>
+    Public Sub Load_shows_the_family_rows_of_the_pattern()
+        FreshDb()
+        AutoCloseMessages()
+        Dim f As New Form1()
+        Try
+            f.plan_sel_family_no.Text = "1"
+            f.sel_fami_pat_no.Text = "1"
+            f.Show()
+            Application.DoEvents()
+
+            Assert.Equal("プロフィール", f.main_program_tabcontrol.SelectedTab.Text)
+            Assert.Equal("山田 太郎", f.profile_family_datalist.Rows(0).Cells("profile_name_colum").Value)
+            Assert.Equal("本人", f.profile_family_datalist.Rows(0).Cells("profile_relation_colum").FormattedValue)
+            Assert.Equal(2, f.profile_family_datalist.RowCount)
+            Assert.Equal("山田 太郎様(43)", f.name_fam1.Text)
+            ' 家族が入っているので、入力のタブは外されない
+            Assert.Contains(f.financial_assets_tab, f.main_program_tabcontrol.TabPages.Cast(Of TabPage))
+        Finally
+            f.Dispose()
+        End Try
+    End Sub
+
+End Class
