@@ -1,8 +1,9 @@
 Partial Class Form1
     Inherits System.Windows.Forms.Form
 
-    'メニュー
+    'メニューの ToolStripMenuItem を載せるメニュー
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    'Form1 のコードが使い、どの部品にも宣言の無いコントロール（予算と企業手当ての見出しを含む）
     Friend WithEvents master_btn As System.Windows.Forms.Button
     Friend WithEvents cash_flow_btn As System.Windows.Forms.Button
     Friend WithEvents saving_graph_btn As System.Windows.Forms.Button
