@@ -1357,7 +1357,7 @@ Namespace moneyDataSetTableAdapters
         End Sub
         
         Private Sub InitCommandCollection()
-            Me._commandCollection = New Global.System.Data.SqlServerCe.SqlCeCommand(0) {}
+            Me._commandCollection = New Global.System.Data.SqlServerCe.SqlCeCommand(3) {}
             Me._commandCollection(0) = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._commandCollection(0).Connection = Me.Connection
             Me._commandCollection(0).CommandText = "SELECT id, family_no, fami_pat_no, emergency_pat_no, house_no, hc_type_mno, real_estate_no, hh_item_"& _ 
@@ -1369,6 +1369,35 @@ Namespace moneyDataSetTableAdapters
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(0).Parameters.Add("@family_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(0).Parameters.Add("@fami_pat_no", Global.System.Data.SqlDbType.Int)
+            Me._commandCollection(1) = New Global.System.Data.SqlServerCe.SqlCeCommand()
+            Me._commandCollection(1).Connection = Me.Connection
+            Me._commandCollection(1).CommandText = "UPDATE eme_house_tbl SET all_expenses = @all_expenses WHERE (family_no = @Original_family_no) AND (f"& _ 
+                "ami_pat_no = @Original_fami_pat_no) AND (house_no = @Original_house_no) AND (emergency_pat_no = 4)"
+            Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
+            Me._commandCollection(1).Parameters.Add("@all_expenses", Global.System.Data.SqlDbType.Int)
+            Me._commandCollection(1).Parameters.Add("@Original_family_no", Global.System.Data.SqlDbType.Int)
+            Me._commandCollection(1).Parameters.Add("@Original_fami_pat_no", Global.System.Data.SqlDbType.Int)
+            Me._commandCollection(1).Parameters.Add("@Original_house_no", Global.System.Data.SqlDbType.Int)
+            Me._commandCollection(2) = New Global.System.Data.SqlServerCe.SqlCeCommand()
+            Me._commandCollection(2).Connection = Me.Connection
+            Me._commandCollection(2).CommandText = "UPDATE eme_house_tbl SET all_val = @all_val WHERE (family_no = @Original_family_no) AND (fami_pat_no"& _ 
+                " = @Original_fami_pat_no) AND (house_no = @Original_house_no) AND (emergency_pat_no = 4)"
+            Me._commandCollection(2).CommandType = Global.System.Data.CommandType.Text
+            Me._commandCollection(2).Parameters.Add("@all_val", Global.System.Data.SqlDbType.Int)
+            Me._commandCollection(2).Parameters.Add("@Original_family_no", Global.System.Data.SqlDbType.Int)
+            Me._commandCollection(2).Parameters.Add("@Original_fami_pat_no", Global.System.Data.SqlDbType.Int)
+            Me._commandCollection(2).Parameters.Add("@Original_house_no", Global.System.Data.SqlDbType.Int)
+            Me._commandCollection(3) = New Global.System.Data.SqlServerCe.SqlCeCommand()
+            Me._commandCollection(3).Connection = Me.Connection
+            Me._commandCollection(3).CommandText = "UPDATE eme_house_tbl SET rent = @rent, housing_costs = @housing_costs WHERE (family_no = @Original_f"& _ 
+                "amily_no) AND (fami_pat_no = @Original_fami_pat_no) AND (house_no = @Original_house_no) AND (emergen"& _ 
+                "cy_pat_no = 4)"
+            Me._commandCollection(3).CommandType = Global.System.Data.CommandType.Text
+            Me._commandCollection(3).Parameters.Add("@rent", Global.System.Data.SqlDbType.Int)
+            Me._commandCollection(3).Parameters.Add("@housing_costs", Global.System.Data.SqlDbType.Int)
+            Me._commandCollection(3).Parameters.Add("@Original_family_no", Global.System.Data.SqlDbType.Int)
+            Me._commandCollection(3).Parameters.Add("@Original_fami_pat_no", Global.System.Data.SqlDbType.Int)
+            Me._commandCollection(3).Parameters.Add("@Original_house_no", Global.System.Data.SqlDbType.Int)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -1381,6 +1410,90 @@ Namespace moneyDataSetTableAdapters
                 dataTable.Clear
             End If
             Dim returnValue As Integer = Me.Adapter.Fill(dataTable)
+            Return returnValue
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Overloads Overridable Function GetData(ByVal family_no As Integer, ByVal fami_pat_no As Integer) As moneyDataSet.eme_house_tbl3DataTable
+            Me.Adapter.SelectCommand = Me.CommandCollection(0)
+            Me.Adapter.SelectCommand.Parameters(0).Value = CType(family_no,Integer)
+            Me.Adapter.SelectCommand.Parameters(1).Value = CType(fami_pat_no,Integer)
+            Dim dataTable As moneyDataSet.eme_house_tbl3DataTable = New moneyDataSet.eme_house_tbl3DataTable()
+            Me.Adapter.Fill(dataTable)
+            Return dataTable
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Overloads Overridable Function all_expenses_up(ByVal all_expenses As Integer, ByVal Original_family_no As Integer, ByVal Original_fami_pat_no As Integer, ByVal Original_house_no As Integer) As Integer
+            Dim command As Global.System.Data.SqlServerCe.SqlCeCommand = Me.CommandCollection(1)
+            command.Parameters(0).Value = CType(all_expenses,Integer)
+            command.Parameters(1).Value = CType(Original_family_no,Integer)
+            command.Parameters(2).Value = CType(Original_fami_pat_no,Integer)
+            command.Parameters(3).Value = CType(Original_house_no,Integer)
+            Dim previousConnectionState As Global.System.Data.ConnectionState = command.Connection.State
+            If ((command.Connection.State And Global.System.Data.ConnectionState.Open)  _
+                        <> Global.System.Data.ConnectionState.Open) Then
+                command.Connection.Open
+            End If
+            Dim returnValue As Integer
+            Try 
+                returnValue = command.ExecuteNonQuery
+            Finally
+                If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
+                    command.Connection.Close
+                End If
+            End Try
+            Return returnValue
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Overloads Overridable Function all_val_up(ByVal all_val As Integer, ByVal Original_family_no As Integer, ByVal Original_fami_pat_no As Integer, ByVal Original_house_no As Integer) As Integer
+            Dim command As Global.System.Data.SqlServerCe.SqlCeCommand = Me.CommandCollection(2)
+            command.Parameters(0).Value = CType(all_val,Integer)
+            command.Parameters(1).Value = CType(Original_family_no,Integer)
+            command.Parameters(2).Value = CType(Original_fami_pat_no,Integer)
+            command.Parameters(3).Value = CType(Original_house_no,Integer)
+            Dim previousConnectionState As Global.System.Data.ConnectionState = command.Connection.State
+            If ((command.Connection.State And Global.System.Data.ConnectionState.Open)  _
+                        <> Global.System.Data.ConnectionState.Open) Then
+                command.Connection.Open
+            End If
+            Dim returnValue As Integer
+            Try 
+                returnValue = command.ExecuteNonQuery
+            Finally
+                If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
+                    command.Connection.Close
+                End If
+            End Try
+            Return returnValue
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Overloads Overridable Function eme_house_val_up(ByVal rent As Integer, ByVal housing_costs As Integer, ByVal Original_family_no As Integer, ByVal Original_fami_pat_no As Integer, ByVal Original_house_no As Integer) As Integer
+            Dim command As Global.System.Data.SqlServerCe.SqlCeCommand = Me.CommandCollection(3)
+            command.Parameters(0).Value = CType(rent,Integer)
+            command.Parameters(1).Value = CType(housing_costs,Integer)
+            command.Parameters(2).Value = CType(Original_family_no,Integer)
+            command.Parameters(3).Value = CType(Original_fami_pat_no,Integer)
+            command.Parameters(4).Value = CType(Original_house_no,Integer)
+            Dim previousConnectionState As Global.System.Data.ConnectionState = command.Connection.State
+            If ((command.Connection.State And Global.System.Data.ConnectionState.Open)  _
+                        <> Global.System.Data.ConnectionState.Open) Then
+                command.Connection.Open
+            End If
+            Dim returnValue As Integer
+            Try 
+                returnValue = command.ExecuteNonQuery
+            Finally
+                If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
+                    command.Connection.Close
+                End If
+            End Try
             Return returnValue
         End Function
         

@@ -885,7 +885,7 @@ Namespace moneyDataSetTableAdapters
         End Sub
         
         Private Sub InitCommandCollection()
-            Me._commandCollection = New Global.System.Data.SqlServerCe.SqlCeCommand(0) {}
+            Me._commandCollection = New Global.System.Data.SqlServerCe.SqlCeCommand(1) {}
             Me._commandCollection(0) = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._commandCollection(0).Connection = Me.Connection
             Me._commandCollection(0).CommandText = "SELECT id, family_no, fami_pat_no, emergency_pat_no, leisure_no, leisure_name, buy_sche_time, buy_bu"& _ 
@@ -894,6 +894,15 @@ Namespace moneyDataSetTableAdapters
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(0).Parameters.Add("@family_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(0).Parameters.Add("@fami_pat_no", Global.System.Data.SqlDbType.Int)
+            Me._commandCollection(1) = New Global.System.Data.SqlServerCe.SqlCeCommand()
+            Me._commandCollection(1).Connection = Me.Connection
+            Me._commandCollection(1).CommandText = "UPDATE eme_leisure_tbl SET buy_val = @buy_val WHERE (family_no = @Original_family_no) AND (fami_pat_"& _ 
+                "no = @Original_fami_pat_no) AND (leisure_no = @Original_leisure_no) AND (emergency_pat_no = 4)"
+            Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
+            Me._commandCollection(1).Parameters.Add("@buy_val", Global.System.Data.SqlDbType.Int)
+            Me._commandCollection(1).Parameters.Add("@Original_family_no", Global.System.Data.SqlDbType.Int)
+            Me._commandCollection(1).Parameters.Add("@Original_fami_pat_no", Global.System.Data.SqlDbType.Int)
+            Me._commandCollection(1).Parameters.Add("@Original_leisure_no", Global.System.Data.SqlDbType.Int)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -906,6 +915,41 @@ Namespace moneyDataSetTableAdapters
                 dataTable.Clear
             End If
             Dim returnValue As Integer = Me.Adapter.Fill(dataTable)
+            Return returnValue
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Overloads Overridable Function GetData(ByVal family_no As Integer, ByVal fami_pat_no As Integer) As moneyDataSet.eme_leisure_tbl3DataTable
+            Me.Adapter.SelectCommand = Me.CommandCollection(0)
+            Me.Adapter.SelectCommand.Parameters(0).Value = CType(family_no,Integer)
+            Me.Adapter.SelectCommand.Parameters(1).Value = CType(fami_pat_no,Integer)
+            Dim dataTable As moneyDataSet.eme_leisure_tbl3DataTable = New moneyDataSet.eme_leisure_tbl3DataTable()
+            Me.Adapter.Fill(dataTable)
+            Return dataTable
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Overloads Overridable Function buy_val_up(ByVal buy_val As Integer, ByVal Original_family_no As Integer, ByVal Original_fami_pat_no As Integer, ByVal Original_leisure_no As Integer) As Integer
+            Dim command As Global.System.Data.SqlServerCe.SqlCeCommand = Me.CommandCollection(1)
+            command.Parameters(0).Value = CType(buy_val,Integer)
+            command.Parameters(1).Value = CType(Original_family_no,Integer)
+            command.Parameters(2).Value = CType(Original_fami_pat_no,Integer)
+            command.Parameters(3).Value = CType(Original_leisure_no,Integer)
+            Dim previousConnectionState As Global.System.Data.ConnectionState = command.Connection.State
+            If ((command.Connection.State And Global.System.Data.ConnectionState.Open)  _
+                        <> Global.System.Data.ConnectionState.Open) Then
+                command.Connection.Open
+            End If
+            Dim returnValue As Integer
+            Try 
+                returnValue = command.ExecuteNonQuery
+            Finally
+                If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
+                    command.Connection.Close
+                End If
+            End Try
             Return returnValue
         End Function
         

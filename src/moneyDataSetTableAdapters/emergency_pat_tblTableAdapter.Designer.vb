@@ -1492,7 +1492,7 @@ Namespace moneyDataSetTableAdapters
         End Sub
         
         Private Sub InitCommandCollection()
-            Me._commandCollection = New Global.System.Data.SqlServerCe.SqlCeCommand(2) {}
+            Me._commandCollection = New Global.System.Data.SqlServerCe.SqlCeCommand(6) {}
             Me._commandCollection(0) = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._commandCollection(0).Connection = Me.Connection
             Me._commandCollection(0).CommandText = "SELECT id, family_no, fami_pat_no, emergency_pat_no, emergency_patern, durable_goods_exist, durable_"& _ 
@@ -1506,20 +1506,52 @@ Namespace moneyDataSetTableAdapters
             Me._commandCollection(0).Parameters.Add("@fami_pat_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(1) = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._commandCollection(1).Connection = Me.Connection
-            Me._commandCollection(1).CommandText = "UPDATE emergency_pat_tbl SET education_all = @education_all WHERE (family_no = @Original_family_no) "& _ 
-                "AND (fami_pat_no = @Original_fami_pat_no) AND (emergency_pat_no = 4)"
+            Me._commandCollection(1).CommandText = "UPDATE emergency_pat_tbl SET durable_goods_all = @durable_goods_all WHERE (family_no = @Original_fam"& _ 
+                "ily_no) AND (fami_pat_no = @Original_fami_pat_no) AND (emergency_pat_no = 4)"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
-            Me._commandCollection(1).Parameters.Add("@education_all", Global.System.Data.SqlDbType.Int)
+            Me._commandCollection(1).Parameters.Add("@durable_goods_all", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(1).Parameters.Add("@Original_family_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(1).Parameters.Add("@Original_fami_pat_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(2) = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._commandCollection(2).Connection = Me.Connection
-            Me._commandCollection(2).CommandText = "UPDATE emergency_pat_tbl SET help_all = @help_all WHERE (family_no = @Original_family_no) AND (fami_"& _ 
-                "pat_no = @Original_fami_pat_no) AND (emergency_pat_no = 4)"
+            Me._commandCollection(2).CommandText = "UPDATE emergency_pat_tbl SET education_all = @education_all WHERE (family_no = @Original_family_no) "& _ 
+                "AND (fami_pat_no = @Original_fami_pat_no) AND (emergency_pat_no = 4)"
             Me._commandCollection(2).CommandType = Global.System.Data.CommandType.Text
-            Me._commandCollection(2).Parameters.Add("@help_all", Global.System.Data.SqlDbType.Int)
+            Me._commandCollection(2).Parameters.Add("@education_all", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(2).Parameters.Add("@Original_family_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(2).Parameters.Add("@Original_fami_pat_no", Global.System.Data.SqlDbType.Int)
+            Me._commandCollection(3) = New Global.System.Data.SqlServerCe.SqlCeCommand()
+            Me._commandCollection(3).Connection = Me.Connection
+            Me._commandCollection(3).CommandText = "UPDATE emergency_pat_tbl SET help_all = @help_all WHERE (family_no = @Original_family_no) AND (fami_"& _ 
+                "pat_no = @Original_fami_pat_no) AND (emergency_pat_no = 4)"
+            Me._commandCollection(3).CommandType = Global.System.Data.CommandType.Text
+            Me._commandCollection(3).Parameters.Add("@help_all", Global.System.Data.SqlDbType.Int)
+            Me._commandCollection(3).Parameters.Add("@Original_family_no", Global.System.Data.SqlDbType.Int)
+            Me._commandCollection(3).Parameters.Add("@Original_fami_pat_no", Global.System.Data.SqlDbType.Int)
+            Me._commandCollection(4) = New Global.System.Data.SqlServerCe.SqlCeCommand()
+            Me._commandCollection(4).Connection = Me.Connection
+            Me._commandCollection(4).CommandText = "UPDATE emergency_pat_tbl SET housing_all = @housing_all WHERE (family_no = @Original_family_no) AND "& _ 
+                "(fami_pat_no = @Original_fami_pat_no) AND (emergency_pat_no = 4)"
+            Me._commandCollection(4).CommandType = Global.System.Data.CommandType.Text
+            Me._commandCollection(4).Parameters.Add("@housing_all", Global.System.Data.SqlDbType.Int)
+            Me._commandCollection(4).Parameters.Add("@Original_family_no", Global.System.Data.SqlDbType.Int)
+            Me._commandCollection(4).Parameters.Add("@Original_fami_pat_no", Global.System.Data.SqlDbType.Int)
+            Me._commandCollection(5) = New Global.System.Data.SqlServerCe.SqlCeCommand()
+            Me._commandCollection(5).Connection = Me.Connection
+            Me._commandCollection(5).CommandText = "UPDATE emergency_pat_tbl SET leisure_all = @leisure_all WHERE (family_no = @Original_family_no) AND "& _ 
+                "(fami_pat_no = @Original_fami_pat_no) AND (emergency_pat_no = 4)"
+            Me._commandCollection(5).CommandType = Global.System.Data.CommandType.Text
+            Me._commandCollection(5).Parameters.Add("@leisure_all", Global.System.Data.SqlDbType.Int)
+            Me._commandCollection(5).Parameters.Add("@Original_family_no", Global.System.Data.SqlDbType.Int)
+            Me._commandCollection(5).Parameters.Add("@Original_fami_pat_no", Global.System.Data.SqlDbType.Int)
+            Me._commandCollection(6) = New Global.System.Data.SqlServerCe.SqlCeCommand()
+            Me._commandCollection(6).Connection = Me.Connection
+            Me._commandCollection(6).CommandText = "UPDATE emergency_pat_tbl SET second_life_val = @second_life_val WHERE (family_no = @Original_family_"& _ 
+                "no) AND (fami_pat_no = @Original_fami_pat_no) AND (emergency_pat_no = 4)"
+            Me._commandCollection(6).CommandType = Global.System.Data.CommandType.Text
+            Me._commandCollection(6).Parameters.Add("@second_life_val", Global.System.Data.SqlDbType.Int)
+            Me._commandCollection(6).Parameters.Add("@Original_family_no", Global.System.Data.SqlDbType.Int)
+            Me._commandCollection(6).Parameters.Add("@Original_fami_pat_no", Global.System.Data.SqlDbType.Int)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -1535,8 +1567,31 @@ Namespace moneyDataSetTableAdapters
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Overridable Function education_all_up(ByVal education_all As Integer, ByVal Original_family_no As Integer, ByVal Original_fami_pat_no As Integer) As Integer
+        Public Overloads Overridable Function durable_goods_all_up(ByVal durable_goods_all As Integer, ByVal Original_family_no As Integer, ByVal Original_fami_pat_no As Integer) As Integer
             Dim command As Global.System.Data.SqlServerCe.SqlCeCommand = Me.CommandCollection(1)
+            command.Parameters(0).Value = CType(durable_goods_all,Integer)
+            command.Parameters(1).Value = CType(Original_family_no,Integer)
+            command.Parameters(2).Value = CType(Original_fami_pat_no,Integer)
+            Dim previousConnectionState As Global.System.Data.ConnectionState = command.Connection.State
+            If ((command.Connection.State And Global.System.Data.ConnectionState.Open)  _
+                        <> Global.System.Data.ConnectionState.Open) Then
+                command.Connection.Open
+            End If
+            Dim returnValue As Integer
+            Try 
+                returnValue = command.ExecuteNonQuery
+            Finally
+                If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
+                    command.Connection.Close
+                End If
+            End Try
+            Return returnValue
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Overloads Overridable Function education_all_up(ByVal education_all As Integer, ByVal Original_family_no As Integer, ByVal Original_fami_pat_no As Integer) As Integer
+            Dim command As Global.System.Data.SqlServerCe.SqlCeCommand = Me.CommandCollection(2)
             command.Parameters(0).Value = CType(education_all,Integer)
             command.Parameters(1).Value = CType(Original_family_no,Integer)
             command.Parameters(2).Value = CType(Original_fami_pat_no,Integer)
@@ -1559,8 +1614,77 @@ Namespace moneyDataSetTableAdapters
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Overloads Overridable Function help_all_up(ByVal help_all As Integer, ByVal Original_family_no As Integer, ByVal Original_fami_pat_no As Integer) As Integer
-            Dim command As Global.System.Data.SqlServerCe.SqlCeCommand = Me.CommandCollection(2)
+            Dim command As Global.System.Data.SqlServerCe.SqlCeCommand = Me.CommandCollection(3)
             command.Parameters(0).Value = CType(help_all,Integer)
+            command.Parameters(1).Value = CType(Original_family_no,Integer)
+            command.Parameters(2).Value = CType(Original_fami_pat_no,Integer)
+            Dim previousConnectionState As Global.System.Data.ConnectionState = command.Connection.State
+            If ((command.Connection.State And Global.System.Data.ConnectionState.Open)  _
+                        <> Global.System.Data.ConnectionState.Open) Then
+                command.Connection.Open
+            End If
+            Dim returnValue As Integer
+            Try 
+                returnValue = command.ExecuteNonQuery
+            Finally
+                If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
+                    command.Connection.Close
+                End If
+            End Try
+            Return returnValue
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Overloads Overridable Function housing_all_up(ByVal housing_all As Integer, ByVal Original_family_no As Integer, ByVal Original_fami_pat_no As Integer) As Integer
+            Dim command As Global.System.Data.SqlServerCe.SqlCeCommand = Me.CommandCollection(4)
+            command.Parameters(0).Value = CType(housing_all,Integer)
+            command.Parameters(1).Value = CType(Original_family_no,Integer)
+            command.Parameters(2).Value = CType(Original_fami_pat_no,Integer)
+            Dim previousConnectionState As Global.System.Data.ConnectionState = command.Connection.State
+            If ((command.Connection.State And Global.System.Data.ConnectionState.Open)  _
+                        <> Global.System.Data.ConnectionState.Open) Then
+                command.Connection.Open
+            End If
+            Dim returnValue As Integer
+            Try 
+                returnValue = command.ExecuteNonQuery
+            Finally
+                If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
+                    command.Connection.Close
+                End If
+            End Try
+            Return returnValue
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Overloads Overridable Function leisure_all_up(ByVal leisure_all As Integer, ByVal Original_family_no As Integer, ByVal Original_fami_pat_no As Integer) As Integer
+            Dim command As Global.System.Data.SqlServerCe.SqlCeCommand = Me.CommandCollection(5)
+            command.Parameters(0).Value = CType(leisure_all,Integer)
+            command.Parameters(1).Value = CType(Original_family_no,Integer)
+            command.Parameters(2).Value = CType(Original_fami_pat_no,Integer)
+            Dim previousConnectionState As Global.System.Data.ConnectionState = command.Connection.State
+            If ((command.Connection.State And Global.System.Data.ConnectionState.Open)  _
+                        <> Global.System.Data.ConnectionState.Open) Then
+                command.Connection.Open
+            End If
+            Dim returnValue As Integer
+            Try 
+                returnValue = command.ExecuteNonQuery
+            Finally
+                If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
+                    command.Connection.Close
+                End If
+            End Try
+            Return returnValue
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Overloads Overridable Function second_life_all_up(ByVal second_life_val As Integer, ByVal Original_family_no As Integer, ByVal Original_fami_pat_no As Integer) As Integer
+            Dim command As Global.System.Data.SqlServerCe.SqlCeCommand = Me.CommandCollection(6)
+            command.Parameters(0).Value = CType(second_life_val,Integer)
             command.Parameters(1).Value = CType(Original_family_no,Integer)
             command.Parameters(2).Value = CType(Original_fami_pat_no,Integer)
             Dim previousConnectionState As Global.System.Data.ConnectionState = command.Connection.State
