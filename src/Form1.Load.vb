@@ -11,6 +11,7 @@ Partial Public Class Form1
         obj = New Common
         cals = New cals
         exl = New SyvolioExcel
+        Adjust(Me)
 
         'コンボボックスのマスタ
         Me.Build_type_mst1TableAdapter.Fill(Me.MoneyDataSet.build_type_mst1)
@@ -34,17 +35,17 @@ Partial Public Class Form1
 
         'プロフィール
         Me.Fam_pat_tbl_f1TableAdapter.Fill(Me.MoneyDataSet.fam_pat_tbl_f1, CType(Me.plan_sel_family_no.Text, Integer), CType(Me.sel_fami_pat_no.Text, Integer))
-        'Mono の DataGridView は、空で結び付いた一覧に後から入った行を表示しないので、読込の間は一覧の変更を知らせず、読込後に結び直す
-        Me.FamstrutblBindingSource.RaiseListChangedEvents = False
         Me.Fam_stru_tblTableAdapter.Fill(Me.MoneyDataSet.fam_stru_tbl, CType(Me.plan_sel_family_no.Text, Integer), CType(Me.sel_fami_pat_no.Text, Integer))
-        Me.FamstrutblBindingSource.RaiseListChangedEvents = True
-        Me.profile_family_datalist.DataSource = Nothing
-        Me.profile_family_datalist.DataSource = Me.FamstrutblBindingSource
 
         '入力の無いタブを外し、家族のアイコンを表示し、プランのチェックボックスをつなぐ
         tab_status()
         family_status_list()
         SetAll_Click(Me)
     End Sub
+
+    'Mono の Validate は何もしないので、離れる入力欄の値をデータに書き込む（MonoForms 参照）
+    Public Shadows Function Validate() As Boolean
+        Return ValidateEntered(Me)
+    End Function
 
 End Class

@@ -5,6 +5,7 @@ Partial Public Class Form2
     Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         apPath = System.Windows.Forms.Application.StartupPath
         obj = New Common
+        Adjust(Me)
 
         Family_tblTableAdapter.Fill(Me.MoneyDataSet.family_tbl)
         Dim family_tblDataTable As moneyDataSet.family_tblDataTable = Me.MoneyDataSet.family_tbl
@@ -76,5 +77,10 @@ Partial Public Class Form2
         End If
         Me.Dispose()
     End Sub
+
+    'Mono の Validate は何もしないので、離れる入力欄の値をデータに書き込む（MonoForms 参照）
+    Public Shadows Function Validate() As Boolean
+        Return ValidateEntered(Me)
+    End Function
 
 End Class
