@@ -8,7 +8,8 @@ Partial Public Class Form21
     ''' costs per year, the yearly surplus and the savings-account balances, then stores the
     ''' moved-fund totals for the chosen family plan.
     ''' </summary>
-    Private Sub Form21_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Form21_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        cals = New cals
         Dim fampatData = Fam_pat_tblTableAdapter.GetDataBy1(CInt(Me.family_no_text.Text), CInt(Me.fami_pat_no_text.Text))
         ' The year is the text before the first slash of base_date. The assignment converts that
         ' text to Double, so a non-numeric prefix throws here.

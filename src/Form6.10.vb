@@ -11,7 +11,7 @@ Partial Public Class Form6
     ''' Saves an edit to the third preschool field, then rebuilds the raised cost, the preschool
     ''' total and the overall totals. Finally it refreshes Form1 and recalculates the plan.
     ''' </summary>
-    Private Sub preuni3_val_text_Validated(sender As System.Object, e As System.EventArgs)
+    Private Sub preuni3_val_text_Validated(sender As System.Object, e As System.EventArgs) Handles preuni3_val_text.Validated
         ' EndEdit and then UpdateAll must come first. The queries below read rows back from the
         ' database and would otherwise miss the value just typed.
         ChildedutblBindingSource.EndEdit()
@@ -106,7 +106,7 @@ Partial Public Class Form6
     ''' Same steps as the third-field handler, for the fourth field. Only the exponent and the
     ''' update query differ.
     ''' </summary>
-    Private Sub preuni4_val_text_Validated(sender As System.Object, e As System.EventArgs)
+    Private Sub preuni4_val_text_Validated(sender As System.Object, e As System.EventArgs) Handles preuni4_val_text.Validated
         ChildedutblBindingSource.EndEdit()
         TableAdapterManager1.UpdateAll(MoneyDataSet)
 

@@ -1,7 +1,7 @@
 Partial Public Class Form6
     Inherits System.Windows.Forms.Form
 
-    Private Sub preuni5_val_text_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub preuni5_val_text_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles preuni5_val_text.Validated
         ' The typed amount is committed and saved before anything is read back, so the queries
         ' below see the new value.
         Me.ChildedutblBindingSource.EndEdit()
@@ -102,7 +102,7 @@ Partial Public Class Form6
 
     End Sub
 
-    Private Sub preuni6_val_text_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub preuni6_val_text_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles preuni6_val_text.Validated
         ' The same save-first order as the preuni5 handler applies; the lookups below also use
         ' only row 0.
         Me.ChildedutblBindingSource.EndEdit()

@@ -17,7 +17,7 @@ Partial Public Class Form6
     ''' row 0 of each lookup is used, so each lookup must return at least one row or indexing
     ''' throws.
     ''' </summary>
-    Private Sub uni1_val_text_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub uni1_val_text_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles uni1_val_text.Validated
         ' The commit and save must come before GetData, or the rows read back would still hold the
         ' old value.
         Me.ChildedutblBindingSource.EndEdit()
@@ -125,7 +125,7 @@ Partial Public Class Form6
     ''' one larger: 23 + totals - age - 5. So with age 10 and totals 0, pow is 8, not 7, and the
     ''' result is written to uni2_upval.
     ''' </summary>
-    Private Sub uni2_val_text_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub uni2_val_text_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles uni2_val_text.Validated
         ' Saving first means the GetData calls below see the edited value.
         Me.ChildedutblBindingSource.EndEdit()
         Me.TableAdapterManager1.UpdateAll(Me.MoneyDataSet)

@@ -6,7 +6,7 @@ Partial Public Class Form6
     ''' stores that year's cost grown to its future year. It then rewrites the preschool and overall
     ''' totals and refreshes this form, the matching Form1 table and the plan.
     ''' </summary>
-    Private Sub kind5_val_text_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub kind5_val_text_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles kind5_val_text.Validated
         ' Edits must reach the database before the GetData calls below read the stored rows back,
         ' or the totals would leave out the new value.
         Me.ChildedutblBindingSource.EndEdit()
@@ -95,7 +95,7 @@ Partial Public Class Form6
     ''' <summary>
     ''' Follows the same steps as the fifth-year handler, for the sixth preschool year.
     ''' </summary>
-    Private Sub kind6_val_text_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub kind6_val_text_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles kind6_val_text.Validated
 
         ' This save must run before the reads below, as in the fifth-year handler.
         Me.ChildedutblBindingSource.EndEdit()

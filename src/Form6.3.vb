@@ -16,7 +16,7 @@ Partial Public Class Form6
     ''' refreshes the lists and recalculates the plan. Row (0) of every query is read without a
     ''' count check, so an empty result throws.
     ''' </summary>
-    Private Sub ele1_val_text_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ele1_val_text_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles ele1_val_text.Validated
         ' Commits the pending text box edit into the dataset. UpdateAll then writes it to the
         ' database, and the GetData reads below depend on that write.
         Me.ChildedutblBindingSource.EndEdit()
@@ -104,7 +104,7 @@ Partial Public Class Form6
     ''' Same steps as the first-year handler, but for the second-year elementary cost. Only the
     ''' inflation exponent and the updated year column differ.
     ''' </summary>
-    Private Sub ele2_val_text_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ele2_val_text_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles ele2_val_text.Validated
         Me.ChildedutblBindingSource.EndEdit()
         Me.TableAdapterManager1.UpdateAll(Me.MoneyDataSet)
         Dim child_edu_tbl_data As moneyDataSet.child_edu_tblDataTable

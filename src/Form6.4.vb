@@ -5,7 +5,7 @@ Partial Public Class Form6
     ''' Saves the year-three elementary cost, projects it, then stores the elementary and overall
     ''' education totals for this child.
     ''' </summary>
-    Private Sub ele3_val_text_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ele3_val_text_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles ele3_val_text.Validated
         ' The pending edit must be written to the database first. The totals below are read back
         ' from the table, so without this they would miss the new year-three value.
         Me.ChildedutblBindingSource.EndEdit()
@@ -102,7 +102,7 @@ Partial Public Class Form6
     ''' Saves the year-four elementary cost, projects it, then stores the elementary and overall
     ''' education totals for this child.
     ''' </summary>
-    Private Sub ele4_val_text_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ele4_val_text_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles ele4_val_text.Validated
         ' The pending edit must be written to the database first. The totals below are read back
         ' from the table, so without this they would miss the new year-four value.
         Me.ChildedutblBindingSource.EndEdit()

@@ -5,7 +5,7 @@ Partial Public Class Form6
     ''' Saves the year-five cost and projects it by the education inflation rate. It then rebuilds
     ''' the school and overall totals and refreshes the main screen and plan totals.
     ''' </summary>
-    Private Sub ele5_val_text_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ele5_val_text_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles ele5_val_text.Validated
         ' The edit must be committed and saved before the GetData calls below. Those calls read
         ' from the database, not from the bound dataset, so skipping this would leave them reading
         ' the old entry.
@@ -94,7 +94,7 @@ Partial Public Class Form6
     ''' <summary>
     ''' Does the same as the year-five handler, but for year six, whose exponent is one year larger.
     ''' </summary>
-    Private Sub ele6_val_text_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ele6_val_text_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles ele6_val_text.Validated
         ' As in year five, committing and saving must come first so the GetData calls below read
         ' the new entry.
         Me.ChildedutblBindingSource.EndEdit()

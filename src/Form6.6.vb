@@ -12,7 +12,7 @@ Partial Public Class Form6
     ''' entry and stores its inflated projection, then recomputes and stores the stage and overall
     ''' education totals and refreshes Form1.
     ''' </summary>
-    Private Sub mid1_val_text_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub mid1_val_text_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles mid1_val_text.Validated
         ' The typed value must be committed and saved before anything else. The GetData calls
         ' below read from the database, and the totals would otherwise miss this entry.
         ChildedutblBindingSource.EndEdit()
@@ -103,7 +103,7 @@ Partial Public Class Form6
     ''' Same steps as mid1_val_text_Validated, but projects the second middle-school year one year
     ''' less far ahead and writes mid2_upval.
     ''' </summary>
-    Private Sub mid2_val_text_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub mid2_val_text_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles mid2_val_text.Validated
         ChildedutblBindingSource.EndEdit()
         TableAdapterManager1.UpdateAll(MoneyDataSet)
 

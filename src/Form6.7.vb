@@ -12,7 +12,7 @@ Partial Public Class Form6
     ''' and the child's overall totals, refreshes this form and Form1, and recalculates the family
     ''' plan.
     ''' </summary>
-    Private Sub mid3_val_text_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub mid3_val_text_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles mid3_val_text.Validated
         Dim child_edu_tbl_fs_no_data As MoneyDataSet.child_edu_tblDataTable
         Dim fam_pat_tbl_base_data_data As MoneyDataSet.fam_pat_tblDataTable
         Dim fam_str_age_data As MoneyDataSet.fam_stru_tblDataTable
@@ -127,7 +127,7 @@ Partial Public Class Form6
     ''' Runs after the first high-school cost is validated. It follows the same steps as the
     ''' middle-school handler, but projects to the first high-school year.
     ''' </summary>
-    Private Sub high1_val_text_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub high1_val_text_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles high1_val_text.Validated
         Dim child_edu_tbl_fs_no_data As MoneyDataSet.child_edu_tblDataTable
         Dim fam_pat_tbl_base_data_data As MoneyDataSet.fam_pat_tblDataTable
         Dim fam_str_age_data As MoneyDataSet.fam_stru_tblDataTable

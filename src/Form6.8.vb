@@ -6,7 +6,7 @@ Partial Public Class Form6
     ''' the projected second-year amount, stores the high-school and overall totals, refreshes both
     ''' forms and reruns the overall education calculation.
     ''' </summary>
-    Private Sub high2_val_text_Validated(sender As Object, e As System.EventArgs)
+    Private Sub high2_val_text_Validated(sender As Object, e As System.EventArgs) Handles high2_val_text.Validated
         ' EndEdit pushes the typed value into the bound row before UpdateAll writes it. Without
         ' it, the rows read back below would still hold the old amount.
         ChildedutblBindingSource.EndEdit()
@@ -102,7 +102,7 @@ Partial Public Class Form6
     ''' <summary>
     ''' Same steps as the second-year handler, for the third-year box and column.
     ''' </summary>
-    Private Sub high3_val_text_Validated(sender As Object, e As System.EventArgs)
+    Private Sub high3_val_text_Validated(sender As Object, e As System.EventArgs) Handles high3_val_text.Validated
         ChildedutblBindingSource.EndEdit()
         TableAdapterManager1.UpdateAll(MoneyDataSet)
         Dim chi_edu_tbl As MONEY_BALANCE_PLANNING.moneyDataSet.child_edu_tblDataTable = Child_edu_tblTableAdapter.GetData(CInt(family_no_text.Text), CInt(fami_pat_no_text.Text), CInt(edu_type.Text))

@@ -15,7 +15,7 @@ Partial Public Class Form6
     ''' overall education totals. It then refreshes this form and the main window. The whole
     ''' sequence reruns on each validation.
     ''' </summary>
-    Private Sub preuni1_val_text_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub preuni1_val_text_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles preuni1_val_text.Validated
         ' EndEdit must come before UpdateAll so the typed value reaches the DataSet before it is
         ' saved. The queries below read the database, not the DataSet.
         Me.ChildedutblBindingSource.EndEdit()
@@ -120,7 +120,7 @@ Partial Public Class Form6
     ''' <summary>
     ''' The year-2 handler follows the same steps as year 1, with its own exponent and column.
     ''' </summary>
-    Private Sub preuni2_val_text_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub preuni2_val_text_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles preuni2_val_text.Validated
         Me.ChildedutblBindingSource.EndEdit()
         Me.TableAdapterManager1.UpdateAll(MoneyDataSet)
 

@@ -26,7 +26,7 @@ Partial Public Class Form6
     ''' stores the inflated cost, rewrites the kindergarten and education totals, then refreshes
     ''' this form and Form1.
     ''' </summary>
-    Private Sub kind3_val_text_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub kind3_val_text_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles kind3_val_text.Validated
         ' EndEdit pushes the bound text box value into the row, so UpdateAll writes it to the
         ' database. The totals re-read below would otherwise still hold the old kind3_val.
         Me.ChildedutblBindingSource.EndEdit()
@@ -132,7 +132,7 @@ Partial Public Class Form6
     ''' Same steps as the year-three handler, but for the year-four box, stored through
     ''' kind4_upval_up.
     ''' </summary>
-    Private Sub kind4_val_text_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub kind4_val_text_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles kind4_val_text.Validated
         Me.ChildedutblBindingSource.EndEdit()
         Me.TableAdapterManager1.UpdateAll(Me.MoneyDataSet)
 

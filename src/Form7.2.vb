@@ -4,7 +4,8 @@ Partial Public Class Form7
     ''' <summary>
     ''' Fills the four rate tables with the rows for one family and plan.
     ''' </summary>
-    Private Sub Form7_Load(sender As System.Object, e As System.EventArgs)
+    Private Sub Form7_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+        obj = New Common
         obj.FormCk(Panel6)
 
 

@@ -5,7 +5,7 @@ Partial Public Class Form8
     ''' Commits the bound row and saves the whole dataset first, so the GetData queries below read
     ''' the values just typed rather than older database values.
     ''' </summary>
-    Private Sub ele4_val_text_Validated(sender As Object, e As EventArgs)
+    Private Sub ele4_val_text_Validated(sender As Object, e As EventArgs) Handles ele4_val_text.Validated
         EmechiedutblBindingSource.EndEdit()
         TableAdapterManager1.UpdateAll(Me.MoneyDataSet)
         ' 1. 학교 비상비 값 가져와서 업데이트

@@ -8,7 +8,7 @@ Partial Public Class Form8
     ''' the grids on this form and on the main screen. The family, plan, edu_type and status_type
     ''' boxes must all hold integers, or CInt throws before anything is written.
     ''' </summary>
-    Private Sub ele5_val_text_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ele5_val_text_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles ele5_val_text.Validated
         ' Commit the pending edit and write the dataset first, so the rows read back below already
         ' contain the value just typed.
         Me.EmechiedutblBindingSource.EndEdit()

@@ -7,7 +7,7 @@ Partial Public Class Form8
     ''' Runs after the ele6 box is validated. It saves the edit, grows the ele6 cost to its school
     ''' year, stores it, and recomputes the school-stage and overall totals.
     ''' </summary>
-    Private Sub ele6_val_text_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ele6_val_text_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles ele6_val_text.Validated
 
 
         ' EndEdit pushes the pending box value into MoneyDataSet so UpdateAll writes it. The

@@ -12,7 +12,7 @@ Partial Public Class Form8
     ''' total and rewrites the overall raw and projected education totals. Last, it reloads this
     ''' form and the matching Form1 tables.
     ''' </summary>
-    Private Sub mid1_val_text_Validated(sender As Object, e As EventArgs)
+    Private Sub mid1_val_text_Validated(sender As Object, e As EventArgs) Handles mid1_val_text.Validated
 
         ' Commits pending edits from the bound text boxes to the database first, so the GetData
         ' reads below see the values just typed rather than the old stored ones.

@@ -7,7 +7,7 @@ Partial Public Class Form8
     ''' it grown by the education increase rate, recomputes this child's totals, then refreshes the
     ''' matching tables and totals on Form1.
     ''' </summary>
-    Private Sub mid2_val_text_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub mid2_val_text_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles mid2_val_text.Validated
         ' The edit is committed and saved before any GetData call, because those calls read from
         ' the database, not from the in-memory DataSet.
         Me.EmechiedutblBindingSource.EndEdit()

@@ -7,7 +7,7 @@ Partial Public Class Form8
     ''' with the three-year sum. It then recomputes the child's totals and refreshes the main form's
     ''' tables for the current scenario.
     ''' </summary>
-    Private Sub mid3_val_text_Validated(sender As Object, e As EventArgs)
+    Private Sub mid3_val_text_Validated(sender As Object, e As EventArgs) Handles mid3_val_text.Validated
         ' The pending edit must be committed before UpdateAll, or the typed value is not written
         ' and the reads below see the old value.
         Me.EmechiedutblBindingSource.EndEdit()

@@ -13,7 +13,7 @@ Partial Public Class Form8
     ''' the inflation-projected cost, and recomputes the high-school and overall totals. It then
     ''' refreshes the Form1 tables for the current status.
     ''' </summary>
-    Private Sub high1_val_text_Validated(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub high1_val_text_Validated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles high1_val_text.Validated
         ' EndEdit and UpdateAll must run first so the newly typed high1 value is in the database.
         ' Otherwise the re-read totals below would still use the old figure.
         EmechiedutblBindingSource.EndEdit()

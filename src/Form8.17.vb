@@ -6,7 +6,7 @@ Partial Public Class Form8
     ''' inflated cost and the new totals, then refreshes the main form for the plan type in
     ''' status_type.
     ''' </summary>
-    Private Sub high2_val_text_Validated(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub high2_val_text_Validated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles high2_val_text.Validated
         ' Commits the pending edit into the DataSet first, so UpdateAll writes the typed value and
         ' the queries below read it rather than the old one.
         Me.EmechiedutblBindingSource.EndEdit()

@@ -9,7 +9,7 @@ Partial Public Class Form8
     ''' saves the high-school and overall education totals for the child, then reloads this form's
     ''' and Form1's education tables.
     ''' </summary>
-    Private Sub high3_val_text_Validated(sender As Object, e As EventArgs)
+    Private Sub high3_val_text_Validated(sender As Object, e As EventArgs) Handles high3_val_text.Validated
         ' The edit must be committed and saved before the queries below, or GetData would return
         ' rows without the new value.
         EmechiedutblBindingSource.EndEdit()

@@ -14,7 +14,7 @@ Partial Public Class Form8
     ''' recomputes and saves the preschool sum and both overall education totals, and refreshes the
     ''' Form1 tables for the current status.
     ''' </summary>
-    Private Sub preuni1_val_text_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub preuni1_val_text_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles preuni1_val_text.Validated
         ' Commit the bound edit and save every changed table first. The queries below read the
         ' database, not MoneyDataSet, so an unsaved entry would be left out of the totals.
         EmechiedutblBindingSource.EndEdit()

@@ -7,7 +7,9 @@ Partial Public Class Form8
     ''' An exception in any step skips every step after it, so the records are never loaded when a
     ''' reference fill fails.
     ''' </summary>
-    Private Sub Form8_Load(sender As System.Object, e As System.EventArgs)
+    Private Sub Form8_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+        obj = New Common
+        cals = New cals
         Call obj.FormCk(child_edu_panel)
         ' The reference lists are filled into DataSet1, which is a separate dataset from
         ' MoneyDataSet, where the cost records are held.

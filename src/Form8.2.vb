@@ -12,7 +12,7 @@ Partial Public Class Form8
     ''' plan tables on Form1. The kind text boxes must hold whole numbers, and each lookup must
     ''' return at least one row, or a conversion or index exception is thrown part-way through.
     ''' </summary>
-    Private Sub kind2_val_text_Validated(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub kind2_val_text_Validated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles kind2_val_text.Validated
 
         Dim val1_t As Integer = 0
 

@@ -5,7 +5,7 @@ Partial Public Class Form8
     ''' After the second pre-school cost is validated, this saves it, projects it forward, rewrites
     ''' the stage and overall totals, and refreshes the matching main-window tables.
     ''' </summary>
-    Private Sub preuni2_val_text_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub preuni2_val_text_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles preuni2_val_text.Validated
         ' Pending edits are committed and saved first, so the queries below read the value just
         ' typed rather than the old stored one.
         Me.EmechiedutblBindingSource.EndEdit()

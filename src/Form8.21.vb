@@ -11,7 +11,7 @@ Partial Public Class Form8
     ''' totals the six boxes, stores the results, and refreshes the summary tables for the plan
     ''' status.
     ''' </summary>
-    Private Sub preuni3_val_text_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub preuni3_val_text_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles preuni3_val_text.Validated
         ' Pending edits are committed and saved first, so the queries below read what the user
         ' just typed and not the older stored values.
         EmechiedutblBindingSource.EndEdit()

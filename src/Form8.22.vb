@@ -7,7 +7,7 @@ Partial Public Class Form8
     ''' grids on Form1. Every (0) lookup below needs at least one row for this family and pattern,
     ''' otherwise it throws.
     ''' </summary>
-    Private Sub preuni4_val_text_Validated(sender As System.Object, e As System.EventArgs)
+    Private Sub preuni4_val_text_Validated(sender As System.Object, e As System.EventArgs) Handles preuni4_val_text.Validated
         Dim chiedutmp As moneyDataSet.eme_chi_edu_tblDataTable
         Dim preunipat As moneyDataSet.fam_pat_tblDataTable
         Dim preuniincreasetmp As moneyDataSet.increase_budget_pay_tblDataTable

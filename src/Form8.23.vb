@@ -6,7 +6,7 @@ Partial Public Class Form8
     ''' overall totals, then reloads and recalculates the matching Form1 tables. The order matters
     ''' because each read depends on the writes before it.
     ''' </summary>
-    Private Sub preuni5_val_text_Validated(sender As Object, e As System.EventArgs)
+    Private Sub preuni5_val_text_Validated(sender As Object, e As System.EventArgs) Handles preuni5_val_text.Validated
         ' Commits the pending edit to the DataSet row so that UpdateAll writes the value just
         ' typed rather than the old one.
         EmechiedutblBindingSource.EndEdit()

@@ -9,7 +9,7 @@ Partial Public Class Form8
     Friend WithEvents uni5_val_text As System.Windows.Forms.TextBox
     Friend WithEvents uni2_val_text As System.Windows.Forms.TextBox
 
-    Private Sub uni1_val_text_Validated(sender As Object, e As System.EventArgs)
+    Private Sub uni1_val_text_Validated(sender As Object, e As System.EventArgs) Handles uni1_val_text.Validated
         ' Commit the pending edit and save it first, so the GetData calls below read the entered
         ' values instead of the stored ones.
         Me.EmechiedutblBindingSource.EndEdit()

@@ -6,7 +6,7 @@ Partial Public Class Form8
     ''' Runs once the third university-year entry loses focus and passes validation. It saves the
     ''' entry, projects it forward with inflation, then recomputes and stores this child's totals.
     ''' </summary>
-    Private Sub uni3_val_text_Validated(sender As Object, e As System.EventArgs)
+    Private Sub uni3_val_text_Validated(sender As Object, e As System.EventArgs) Handles uni3_val_text.Validated
 
 
         ' The entry is committed and written to the database first, because every query below

@@ -8,7 +8,7 @@ Partial Public Class Form8
     ''' then recomputes this child's overall education totals and refreshes the matching tables on
     ''' Form1.
     ''' </summary>
-    Private Sub uni4_val_text_Validated(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub uni4_val_text_Validated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles uni4_val_text.Validated
         ' Commits the pending edit into the dataset; without it UpdateAll would skip the value
         ' just typed and the reads below would see old rows.
         Me.EmechiedutblBindingSource.EndEdit()

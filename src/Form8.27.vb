@@ -7,7 +7,7 @@ Partial Public Class Form8
     ''' main plan. The child-education, plan, rate and family-structure lookups must each return a
     ''' row, because only row 0 is read and an empty result throws.
     ''' </summary>
-    Private Sub uni5_val_text_Validated(sender As Object, e As EventArgs)
+    Private Sub uni5_val_text_Validated(sender As Object, e As EventArgs) Handles uni5_val_text.Validated
         ' This pushes the pending textbox edit into the bound row. Without it, UpdateAll would not
         ' see the new value and would not save it.
         EmechiedutblBindingSource.EndEdit()

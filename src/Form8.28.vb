@@ -10,7 +10,7 @@ Partial Public Class Form8
     ''' year's inflated cost, the university total and the child's overall totals, then refreshes
     ''' the plan tables for the current status type.
     ''' </summary>
-    Private Sub uni6_val_text_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub uni6_val_text_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles uni6_val_text.Validated
         '********明細表のタイプと修学ステータスタイプ他の変更*************
 
         EmechiedutblBindingSource.EndEdit()

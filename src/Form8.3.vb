@@ -6,7 +6,7 @@ Partial Public Class Form8
     ''' forward, stores the kindergarten and full-education totals, and refreshes the matching Form1
     ''' tables. Every step depends on the rows saved before it, so keep the order.
     ''' </summary>
-    Private Sub kind3_val_text_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub kind3_val_text_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles kind3_val_text.Validated
         ' Commits the pending edit into the dataset first, so UpdateAll writes the new kind3 value
         ' rather than the old one.
         EmechiedutblBindingSource.EndEdit()

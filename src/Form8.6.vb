@@ -1,7 +1,7 @@
 Partial Public Class Form8
     Inherits System.Windows.Forms.Form
 
-    Private Sub kind6_val_text_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub kind6_val_text_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles kind6_val_text.Validated
         Dim dd As moneyDataSet.eme_chi_edu_tblDataTable
         Dim da As moneyDataSet.fam_pat_tblDataTable
         Dim increase_budget_per_val As Integer

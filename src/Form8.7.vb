@@ -15,7 +15,7 @@ Partial Public Class Form8
     ''' first-year cost, stores the school and overall totals, then refreshes the plan view on Form1
     ''' that matches status_type.
     ''' </summary>
-    Private Sub ele1_val_text_Validated(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ele1_val_text_Validated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ele1_val_text.Validated
 
 
         ' The pending edit is committed and written to the database first. The totals below are

@@ -1,7 +1,7 @@
 Partial Public Class Form8
     Inherits System.Windows.Forms.Form
 
-    Private Sub ele2_val_text_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ele2_val_text_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles ele2_val_text.Validated
 
         '----------------------兒童教育費用----------------------
         Me.EmechiedutblBindingSource.EndEdit()         '更新

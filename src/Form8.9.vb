@@ -7,7 +7,7 @@ Partial Public Class Form8
     ''' each query must return at least one row or an IndexOutOfRangeException stops the handler
     ''' partway, after the save.
     ''' </summary>
-    Private Sub ele3_val_text_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ele3_val_text_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles ele3_val_text.Validated
         ' EndEdit must come before UpdateAll, or the edit still pending in the binding source is
         ' not written. Both must come before the queries below, which read stored rows rather than
         ' the DataSet.

@@ -30,7 +30,7 @@ Partial Public Class Form8
     ''' for the same status. Every CInt on a text box throws if that box is empty or not a whole
     ''' number.
     ''' </summary>
-    Private Sub kind1_val_text_Validated(sender As Object, e As EventArgs)
+    Private Sub kind1_val_text_Validated(sender As Object, e As EventArgs) Handles kind1_val_text.Validated
 
         ' Commits the pending edit in the bound row so UpdateAll writes it. Without this, the
         ' value just typed is not saved and the later queries read the old value.

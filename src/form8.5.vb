@@ -22,7 +22,7 @@ Partial Public Class Form8
     ''' inflation-adjusted value, recomputes the preschool and overall education totals, then
     ''' refreshes the matching plan group on Form1.
     ''' </summary>
-    Private Sub kind5_val_text_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub kind5_val_text_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles kind5_val_text.Validated
 
         ' The pending edit must be committed and saved before any re-query. The reads that follow
         ' come from the database, so skipping this would compute totals from the old kind5_val.

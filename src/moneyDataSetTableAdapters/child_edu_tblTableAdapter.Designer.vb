@@ -369,7 +369,7 @@ Namespace moneyDataSetTableAdapters
         End Sub
         
         Private Sub InitCommandCollection()
-            Me._commandCollection = New Global.System.Data.SqlServerCe.SqlCeCommand(38) {}
+            Me._commandCollection = New Global.System.Data.SqlServerCe.SqlCeCommand(42) {}
             Me._commandCollection(0) = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._commandCollection(0).Connection = Me.Connection
             Me._commandCollection(0).CommandText = "SELECT id, family_no, fami_pat_no, child_edu_no, child_edu_fs_no, sch_status_mno, sch_status_grade, "& _ 
@@ -772,6 +772,42 @@ Namespace moneyDataSetTableAdapters
             Me._commandCollection(38).Parameters.Add("@Original_family_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(38).Parameters.Add("@Original_fami_pat_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(38).Parameters.Add("@Original_child_edu_no", Global.System.Data.SqlDbType.Int)
+            Me._commandCollection(39) = New Global.System.Data.SqlServerCe.SqlCeCommand()
+            Me._commandCollection(39).Connection = Me.Connection
+            Me._commandCollection(39).CommandText = "UPDATE child_edu_tbl SET kind1_upval = @kind1_upval WHERE (family_no = @Original_family_no) AND (fam"& _ 
+                "i_pat_no = @Original_fami_pat_no) AND (child_edu_no = @Original_child_edu_no)"
+            Me._commandCollection(39).CommandType = Global.System.Data.CommandType.Text
+            Me._commandCollection(39).Parameters.Add("@kind1_upval", Global.System.Data.SqlDbType.Decimal)
+            Me._commandCollection(39).Parameters.Add("@Original_family_no", Global.System.Data.SqlDbType.Int)
+            Me._commandCollection(39).Parameters.Add("@Original_fami_pat_no", Global.System.Data.SqlDbType.Int)
+            Me._commandCollection(39).Parameters.Add("@Original_child_edu_no", Global.System.Data.SqlDbType.Int)
+            Me._commandCollection(40) = New Global.System.Data.SqlServerCe.SqlCeCommand()
+            Me._commandCollection(40).Connection = Me.Connection
+            Me._commandCollection(40).CommandText = "UPDATE child_edu_tbl SET kind2_upval = @kind2_upval WHERE (family_no = @Original_family_no) AND (fam"& _ 
+                "i_pat_no = @Original_fami_pat_no) AND (child_edu_no = @Original_child_edu_no)"
+            Me._commandCollection(40).CommandType = Global.System.Data.CommandType.Text
+            Me._commandCollection(40).Parameters.Add("@kind2_upval", Global.System.Data.SqlDbType.Decimal)
+            Me._commandCollection(40).Parameters.Add("@Original_family_no", Global.System.Data.SqlDbType.Int)
+            Me._commandCollection(40).Parameters.Add("@Original_fami_pat_no", Global.System.Data.SqlDbType.Int)
+            Me._commandCollection(40).Parameters.Add("@Original_child_edu_no", Global.System.Data.SqlDbType.Int)
+            Me._commandCollection(41) = New Global.System.Data.SqlServerCe.SqlCeCommand()
+            Me._commandCollection(41).Connection = Me.Connection
+            Me._commandCollection(41).CommandText = "UPDATE child_edu_tbl SET uni5_upval = @uni5_upval WHERE (family_no = @Original_family_no) AND (fami_"& _ 
+                "pat_no = @Original_fami_pat_no) AND (child_edu_no = @Original_child_edu_no)"
+            Me._commandCollection(41).CommandType = Global.System.Data.CommandType.Text
+            Me._commandCollection(41).Parameters.Add("@uni5_upval", Global.System.Data.SqlDbType.Decimal)
+            Me._commandCollection(41).Parameters.Add("@Original_family_no", Global.System.Data.SqlDbType.Int)
+            Me._commandCollection(41).Parameters.Add("@Original_fami_pat_no", Global.System.Data.SqlDbType.Int)
+            Me._commandCollection(41).Parameters.Add("@Original_child_edu_no", Global.System.Data.SqlDbType.Int)
+            Me._commandCollection(42) = New Global.System.Data.SqlServerCe.SqlCeCommand()
+            Me._commandCollection(42).Connection = Me.Connection
+            Me._commandCollection(42).CommandText = "UPDATE child_edu_tbl SET uni6_upval = @uni6_upval WHERE (family_no = @Original_family_no) AND (fami_"& _ 
+                "pat_no = @Original_fami_pat_no) AND (child_edu_no = @Original_child_edu_no)"
+            Me._commandCollection(42).CommandType = Global.System.Data.CommandType.Text
+            Me._commandCollection(42).Parameters.Add("@uni6_upval", Global.System.Data.SqlDbType.Decimal)
+            Me._commandCollection(42).Parameters.Add("@Original_family_no", Global.System.Data.SqlDbType.Int)
+            Me._commandCollection(42).Parameters.Add("@Original_fami_pat_no", Global.System.Data.SqlDbType.Int)
+            Me._commandCollection(42).Parameters.Add("@Original_child_edu_no", Global.System.Data.SqlDbType.Int)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -1174,6 +1210,56 @@ Namespace moneyDataSetTableAdapters
         Public Overloads Overridable Function kind3_upval_up(ByVal kind3_upval As Decimal, ByVal Original_family_no As Integer, ByVal Original_fami_pat_no As Integer, ByVal Original_child_edu_no As Integer) As Integer
             Dim command As Global.System.Data.SqlServerCe.SqlCeCommand = Me.CommandCollection(15)
             command.Parameters(0).Value = CType(kind3_upval,Decimal)
+            command.Parameters(1).Value = CType(Original_family_no,Integer)
+            command.Parameters(2).Value = CType(Original_fami_pat_no,Integer)
+            command.Parameters(3).Value = CType(Original_child_edu_no,Integer)
+            Dim previousConnectionState As Global.System.Data.ConnectionState = command.Connection.State
+            If ((command.Connection.State And Global.System.Data.ConnectionState.Open)  _
+                        <> Global.System.Data.ConnectionState.Open) Then
+                command.Connection.Open
+            End If
+            Dim returnValue As Integer
+            Try 
+                returnValue = command.ExecuteNonQuery
+            Finally
+                If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
+                    command.Connection.Close
+                End If
+            End Try
+            Return returnValue
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Update, false)>  _
+        Public Overloads Overridable Function kind1_upval_up(ByVal kind1_upval As Decimal, ByVal Original_family_no As Integer, ByVal Original_fami_pat_no As Integer, ByVal Original_child_edu_no As Integer) As Integer
+            Dim command As Global.System.Data.SqlServerCe.SqlCeCommand = Me.CommandCollection(39)
+            command.Parameters(0).Value = CType(kind1_upval,Decimal)
+            command.Parameters(1).Value = CType(Original_family_no,Integer)
+            command.Parameters(2).Value = CType(Original_fami_pat_no,Integer)
+            command.Parameters(3).Value = CType(Original_child_edu_no,Integer)
+            Dim previousConnectionState As Global.System.Data.ConnectionState = command.Connection.State
+            If ((command.Connection.State And Global.System.Data.ConnectionState.Open)  _
+                        <> Global.System.Data.ConnectionState.Open) Then
+                command.Connection.Open
+            End If
+            Dim returnValue As Integer
+            Try 
+                returnValue = command.ExecuteNonQuery
+            Finally
+                If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
+                    command.Connection.Close
+                End If
+            End Try
+            Return returnValue
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Update, false)>  _
+        Public Overloads Overridable Function kind2_upval_up(ByVal kind2_upval As Decimal, ByVal Original_family_no As Integer, ByVal Original_fami_pat_no As Integer, ByVal Original_child_edu_no As Integer) As Integer
+            Dim command As Global.System.Data.SqlServerCe.SqlCeCommand = Me.CommandCollection(40)
+            command.Parameters(0).Value = CType(kind2_upval,Decimal)
             command.Parameters(1).Value = CType(Original_family_no,Integer)
             command.Parameters(2).Value = CType(Original_fami_pat_no,Integer)
             command.Parameters(3).Value = CType(Original_child_edu_no,Integer)
@@ -1679,6 +1765,56 @@ Namespace moneyDataSetTableAdapters
         Public Overloads Overridable Function uni4_upval_up(ByVal uni4_upval As Decimal, ByVal Original_family_no As Integer, ByVal Original_fami_pat_no As Integer, ByVal Original_child_edu_no As Integer) As Integer
             Dim command As Global.System.Data.SqlServerCe.SqlCeCommand = Me.CommandCollection(35)
             command.Parameters(0).Value = CType(uni4_upval,Decimal)
+            command.Parameters(1).Value = CType(Original_family_no,Integer)
+            command.Parameters(2).Value = CType(Original_fami_pat_no,Integer)
+            command.Parameters(3).Value = CType(Original_child_edu_no,Integer)
+            Dim previousConnectionState As Global.System.Data.ConnectionState = command.Connection.State
+            If ((command.Connection.State And Global.System.Data.ConnectionState.Open)  _
+                        <> Global.System.Data.ConnectionState.Open) Then
+                command.Connection.Open
+            End If
+            Dim returnValue As Integer
+            Try 
+                returnValue = command.ExecuteNonQuery
+            Finally
+                If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
+                    command.Connection.Close
+                End If
+            End Try
+            Return returnValue
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Update, false)>  _
+        Public Overloads Overridable Function uni5_upval_up(ByVal uni5_upval As Decimal, ByVal Original_family_no As Integer, ByVal Original_fami_pat_no As Integer, ByVal Original_child_edu_no As Integer) As Integer
+            Dim command As Global.System.Data.SqlServerCe.SqlCeCommand = Me.CommandCollection(41)
+            command.Parameters(0).Value = CType(uni5_upval,Decimal)
+            command.Parameters(1).Value = CType(Original_family_no,Integer)
+            command.Parameters(2).Value = CType(Original_fami_pat_no,Integer)
+            command.Parameters(3).Value = CType(Original_child_edu_no,Integer)
+            Dim previousConnectionState As Global.System.Data.ConnectionState = command.Connection.State
+            If ((command.Connection.State And Global.System.Data.ConnectionState.Open)  _
+                        <> Global.System.Data.ConnectionState.Open) Then
+                command.Connection.Open
+            End If
+            Dim returnValue As Integer
+            Try 
+                returnValue = command.ExecuteNonQuery
+            Finally
+                If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
+                    command.Connection.Close
+                End If
+            End Try
+            Return returnValue
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Update, false)>  _
+        Public Overloads Overridable Function uni6_upval_up(ByVal uni6_upval As Decimal, ByVal Original_family_no As Integer, ByVal Original_fami_pat_no As Integer, ByVal Original_child_edu_no As Integer) As Integer
+            Dim command As Global.System.Data.SqlServerCe.SqlCeCommand = Me.CommandCollection(42)
+            command.Parameters(0).Value = CType(uni6_upval,Decimal)
             command.Parameters(1).Value = CType(Original_family_no,Integer)
             command.Parameters(2).Value = CType(Original_fami_pat_no,Integer)
             command.Parameters(3).Value = CType(Original_child_edu_no,Integer)

@@ -373,7 +373,7 @@ Namespace moneyDataSetTableAdapters
         End Sub
         
         Private Sub InitCommandCollection()
-            Me._commandCollection = New Global.System.Data.SqlServerCe.SqlCeCommand(40) {}
+            Me._commandCollection = New Global.System.Data.SqlServerCe.SqlCeCommand(42) {}
             Me._commandCollection(0) = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._commandCollection(0).Connection = Me.Connection
             Me._commandCollection(0).CommandText = "SELECT id, family_no, fami_pat_no, emergency_pat_no, child_edu_no, child_edu_fs_no, sch_status_mno, "& _ 
@@ -873,6 +873,28 @@ Namespace moneyDataSetTableAdapters
             Me._commandCollection(40).Parameters.Add("@Original_fami_pat_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(40).Parameters.Add("@Original_emergency_pat_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(40).Parameters.Add("@Original_child_edu_no", Global.System.Data.SqlDbType.Int)
+            Me._commandCollection(41) = New Global.System.Data.SqlServerCe.SqlCeCommand()
+            Me._commandCollection(41).Connection = Me.Connection
+            Me._commandCollection(41).CommandText = "UPDATE eme_chi_edu_tbl SET preuni6_upval = @preuni6_upval WHERE (family_no = @Original_family_no) AN"& _ 
+                "D (fami_pat_no = @Original_fami_pat_no) AND (emergency_pat_no = @Original_emergency_pat_no) AND (chi"& _ 
+                "ld_edu_no = @Original_child_edu_no)"
+            Me._commandCollection(41).CommandType = Global.System.Data.CommandType.Text
+            Me._commandCollection(41).Parameters.Add("@preuni6_upval", Global.System.Data.SqlDbType.Decimal)
+            Me._commandCollection(41).Parameters.Add("@Original_family_no", Global.System.Data.SqlDbType.Int)
+            Me._commandCollection(41).Parameters.Add("@Original_fami_pat_no", Global.System.Data.SqlDbType.Int)
+            Me._commandCollection(41).Parameters.Add("@Original_emergency_pat_no", Global.System.Data.SqlDbType.Int)
+            Me._commandCollection(41).Parameters.Add("@Original_child_edu_no", Global.System.Data.SqlDbType.Int)
+            Me._commandCollection(42) = New Global.System.Data.SqlServerCe.SqlCeCommand()
+            Me._commandCollection(42).Connection = Me.Connection
+            Me._commandCollection(42).CommandText = "UPDATE eme_chi_edu_tbl SET uni2_upval = @uni2_upval WHERE (family_no = @Original_family_no) AND (fam"& _ 
+                "i_pat_no = @Original_fami_pat_no) AND (emergency_pat_no = @Original_emergency_pat_no) AND (child_edu"& _ 
+                "_no = @Original_child_edu_no)"
+            Me._commandCollection(42).CommandType = Global.System.Data.CommandType.Text
+            Me._commandCollection(42).Parameters.Add("@uni2_upval", Global.System.Data.SqlDbType.Decimal)
+            Me._commandCollection(42).Parameters.Add("@Original_family_no", Global.System.Data.SqlDbType.Int)
+            Me._commandCollection(42).Parameters.Add("@Original_fami_pat_no", Global.System.Data.SqlDbType.Int)
+            Me._commandCollection(42).Parameters.Add("@Original_emergency_pat_no", Global.System.Data.SqlDbType.Int)
+            Me._commandCollection(42).Parameters.Add("@Original_child_edu_no", Global.System.Data.SqlDbType.Int)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -1735,6 +1757,32 @@ Namespace moneyDataSetTableAdapters
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
          Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Update, false)>  _
+        Public Overloads Overridable Function preuni6_upval_up(ByVal preuni6_upval As Decimal, ByVal Original_family_no As Integer, ByVal Original_fami_pat_no As Integer, ByVal Original_emergency_pat_no As Integer, ByVal Original_child_edu_no As Integer) As Integer
+            Dim command As Global.System.Data.SqlServerCe.SqlCeCommand = Me.CommandCollection(41)
+            command.Parameters(0).Value = CType(preuni6_upval,Decimal)
+            command.Parameters(1).Value = CType(Original_family_no,Integer)
+            command.Parameters(2).Value = CType(Original_fami_pat_no,Integer)
+            command.Parameters(3).Value = CType(Original_emergency_pat_no,Integer)
+            command.Parameters(4).Value = CType(Original_child_edu_no,Integer)
+            Dim previousConnectionState As Global.System.Data.ConnectionState = command.Connection.State
+            If ((command.Connection.State And Global.System.Data.ConnectionState.Open)  _
+                        <> Global.System.Data.ConnectionState.Open) Then
+                command.Connection.Open
+            End If
+            Dim returnValue As Integer
+            Try 
+                returnValue = command.ExecuteNonQuery
+            Finally
+                If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
+                    command.Connection.Close
+                End If
+            End Try
+            Return returnValue
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Update, false)>  _
         Public Overloads Overridable Function preuni_school_val_up(ByVal preuni_school_val As Integer, ByVal Original_family_no As Integer, ByVal Original_fami_pat_no As Integer, ByVal Original_emergency_pat_no As Integer, ByVal Original_child_edu_no As Integer) As Integer
             Dim command As Global.System.Data.SqlServerCe.SqlCeCommand = Me.CommandCollection(32)
             command.Parameters(0).Value = CType(preuni_school_val,Integer)
@@ -1764,6 +1812,32 @@ Namespace moneyDataSetTableAdapters
         Public Overloads Overridable Function uni1_upval_up(ByVal uni1_upval As Decimal, ByVal Original_family_no As Integer, ByVal Original_fami_pat_no As Integer, ByVal Original_emergency_pat_no As Integer, ByVal Original_child_edu_no As Integer) As Integer
             Dim command As Global.System.Data.SqlServerCe.SqlCeCommand = Me.CommandCollection(33)
             command.Parameters(0).Value = CType(uni1_upval,Decimal)
+            command.Parameters(1).Value = CType(Original_family_no,Integer)
+            command.Parameters(2).Value = CType(Original_fami_pat_no,Integer)
+            command.Parameters(3).Value = CType(Original_emergency_pat_no,Integer)
+            command.Parameters(4).Value = CType(Original_child_edu_no,Integer)
+            Dim previousConnectionState As Global.System.Data.ConnectionState = command.Connection.State
+            If ((command.Connection.State And Global.System.Data.ConnectionState.Open)  _
+                        <> Global.System.Data.ConnectionState.Open) Then
+                command.Connection.Open
+            End If
+            Dim returnValue As Integer
+            Try 
+                returnValue = command.ExecuteNonQuery
+            Finally
+                If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
+                    command.Connection.Close
+                End If
+            End Try
+            Return returnValue
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Update, false)>  _
+        Public Overloads Overridable Function uni2_upval_up(ByVal uni2_upval As Decimal, ByVal Original_family_no As Integer, ByVal Original_fami_pat_no As Integer, ByVal Original_emergency_pat_no As Integer, ByVal Original_child_edu_no As Integer) As Integer
+            Dim command As Global.System.Data.SqlServerCe.SqlCeCommand = Me.CommandCollection(42)
+            command.Parameters(0).Value = CType(uni2_upval,Decimal)
             command.Parameters(1).Value = CType(Original_family_no,Integer)
             command.Parameters(2).Value = CType(Original_fami_pat_no,Integer)
             command.Parameters(3).Value = CType(Original_emergency_pat_no,Integer)
