@@ -28,7 +28,9 @@ Partial Public Class Form1
             cf_del("eme_houseyear_tbl", "emergency_no", k)
             rows = cf_rows("eme_house_tbl", "emergency_pat_no", k)
             dt = New moneyDataSet.eme_houseyear_tblDataTable
-            If k = 1 Then last = CInt(family_age_status_r("配偶者", 100))
+            If k = 1 And CInt(family_age_status_r("配偶者", 100)) <> 0 Then
+                last = CInt(family_age_status_r("配偶者", 100))
+            End If
         End If
 
         For Each r As DataRow In rows.Rows

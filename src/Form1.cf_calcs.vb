@@ -150,7 +150,7 @@ Partial Public Class Form1
     'テーブル tbl のこのパターンの行（eme_col を渡した時はそのパターン番号 eme_no の行だけ）
     Private Function cf_rows(ByVal tbl As String, Optional ByVal eme_col As String = "", Optional ByVal eme_no As Integer = 0) As DataTable
         Dim dt As New DataTable
-        Using conn As New SqlCeConnection(My.Settings.moneyConnectionString)
+        Using conn As New SqlCeConnection(My.MySettings.Default.moneyConnectionString)
             conn.Open()
             Dim cmd As SqlCeCommand = conn.CreateCommand()
             cmd.CommandText = "SELECT * FROM [" & tbl & "] WHERE family_no = @family_no AND fami_pat_no = @fami_pat_no"
@@ -169,7 +169,7 @@ Partial Public Class Form1
 
     '年ごとのテーブル tbl からこのパターンの行（eme_col を渡した時はそのパターン番号 eme_no の行だけ）を消す
     Private Sub cf_del(ByVal tbl As String, Optional ByVal eme_col As String = "", Optional ByVal eme_no As Integer = 0)
-        Using conn As New SqlCeConnection(My.Settings.moneyConnectionString)
+        Using conn As New SqlCeConnection(My.MySettings.Default.moneyConnectionString)
             conn.Open()
             Dim cmd As SqlCeCommand = conn.CreateCommand()
             cmd.CommandText = "DELETE FROM [" & tbl & "] WHERE family_no = @family_no AND fami_pat_no = @fami_pat_no"
