@@ -9,9 +9,8 @@ Partial Public Class Form6
     Public obj As Object
 
     ''' <summary>
-    ''' None of these handlers has a Handles clause, so each runs only once attached to its text
-    ''' box's Validating event. All share one body, so every education-year field follows the same
-    ''' numeric rule.
+    ''' Each handler runs on its text box's Validating event. All share one body, so every
+    ''' education-year field follows the same numeric rule.
     ''' </summary>
     Private Sub kind1_val_text_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles kind1_val_text.Validating
         ' The sender and event arguments go on unchanged. This lets the helper see which text box
