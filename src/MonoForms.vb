@@ -1,7 +1,7 @@
 ''' <summary>
 ''' Mono の Windows フォームで、.NET と振る舞いが違う所を合わせる。各フォームの Load から Adjust を呼ぶ。
 ''' ・DataGridView は、一覧が空の時に行が入ると、最初の行の代わりに追加用の行を選んで新しい行を作り、読み込んだ
-'''   行を表示しない。一覧が入れ替わる間（Fill の Clear から読込の終わりまで）は追加用の行を隠し、読込後に戻す。
+'''   行を表示しない。空になった一覧に最初の行が入るまでは追加用の行を隠す。
 ''' ・ContainerControl.Validate は何もしないので、.NET と同じく、フォーカスを離れる入力欄の値をデータに書き込む
 '''   Validate を用意する（フォームの Validate から呼ぶ）。
 ''' </summary>
@@ -16,13 +16,23 @@ Module MonoForms
             Dim grid As DataGridView = TryCast(c, DataGridView)
             Dim bs As BindingSource = If(grid Is Nothing, Nothing, TryCast(grid.DataSource, BindingSource))
             If bs IsNot Nothing AndAlso grid.AllowUserToAddRows Then
+                Dim hidden As Boolean = False
                 AddHandler bs.ListChanged,
                     Sub(sender As Object, e As System.ComponentModel.ListChangedEventArgs)
-                        If e.ListChangedType = System.ComponentModel.ListChangedType.Reset AndAlso grid.AllowUserToAddRows AndAlso form.IsHandleCreated Then
+                        If e.ListChangedType = System.ComponentModel.ListChangedType.Reset AndAlso bs.Count = 0 AndAlso grid.AllowUserToAddRows Then
+                            '空になった一覧に行が入る間は追加用の行を隠す（行が入らなかった時は読込後に戻す）
+                            hidden = True
                             grid.AllowUserToAddRows = False
-                            form.BeginInvoke(New MethodInvoker(Sub() grid.AllowUserToAddRows = True))
+                            If form.IsHandleCreated Then form.BeginInvoke(New MethodInvoker(Sub() If hidden Then hidden = False : grid.AllowUserToAddRows = True))
+                        ElseIf hidden AndAlso bs.Count > 0 Then
+                            '最初の行が表示されたら追加用の行を戻し、.NET と同じく最初の行を選ぶ
+                            hidden = False
+                            grid.AllowUserToAddRows = True
+                            Dim first As DataGridViewColumn = grid.Columns.GetFirstColumn(DataGridViewElementStates.Visible)
+                            If first IsNot Nothing Then grid.CurrentCell = grid.Rows(0).Cells(first.Index)
                         End If
                     End Sub
+                AddHandler grid.Enter, Sub(sender As Object, e As EventArgs) If hidden Then hidden = False : grid.AllowUserToAddRows = True
             End If
             If c.DataBindings.Count > 0 Then
                 Dim input As Control = c
