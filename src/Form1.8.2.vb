@@ -8,7 +8,7 @@ Partial Public Class Form1
 #Region "デザイナーで実装する系"
 #End Region
 
-    Private Sub saving_graph_btn_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub saving_graph_btn_Click(sender As System.Object, e As System.EventArgs) Handles saving_graph_btn.Click
 
         ' Matching is on the tab caption, full-width space included. A renamed or mistyped caption
         ' falls through to the ordinary savings cash flow without any error.

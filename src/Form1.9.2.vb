@@ -1,7 +1,7 @@
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Private Sub flow_stock_btn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)  '20140219 EXCEL切替
+    Private Sub flow_stock_btn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles flow_stock_btn.Click  '20140219 EXCEL切替
         ' Called here and again in Finally, so it runs before this new Excel instance is created
         ' and after the wait ends or any step fails.
         obj.ExcelKill()
@@ -9,7 +9,7 @@ Partial Public Class Form1
         Dim excel_app As New excel.Application
 
         With excel_app.Workbooks
-            ' The template sits under apPath\report; the same path is used again by SaveAs.
+            ' The template sits under apPath\report; SaveAs writes the filled book to apPath\output.
             Dim sfname As String = apPath & "\report\flow_stock.xls"
 
             Dim book_ As excel.Workbook = .Open(sfname)
@@ -702,10 +702,10 @@ Partial Public Class Form1
                         End If
                     Next
 
-                    ' Alerts are off only around SaveAs, so writing over the file at sfname, the
-                    ' template just opened, does not stop on an overwrite prompt.
+                    ' Alerts are off only around SaveAs, so writing over an earlier output does not
+                    ' stop on an overwrite prompt.
                     excel_app.DisplayAlerts = False
-                    sheet_1.SaveAs(sfname)
+                    sheet_1.SaveAs(apPath & "\output\flow_stock.xls")
                     excel_app.DisplayAlerts = True
 
                     '-------------------------------------------------------
