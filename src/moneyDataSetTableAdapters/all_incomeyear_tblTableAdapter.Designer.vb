@@ -1,4 +1,4 @@
-﻿Option Strict Off
+Option Strict Off
 Option Explicit On
 
 
@@ -172,7 +172,7 @@ Namespace moneyDataSetTableAdapters
             Me._commandCollection(1).Connection = Me.Connection
             Me._commandCollection(1).CommandText = "SELECT SUM(all_incomeno) AS all_incomeno, [year], SUM([values]) AS [values] FROM all_incomeyear_tbl "& _ 
                 "WHERE (family_no = @family_no) AND (fami_pat_no = @fami_pat_no) AND ([year] >= @from_year) AND ([yea"& _ 
-                "r] <= @to_year) AND ([all_in_type_no] LIKE N'本人%') GROUP BY [year] ORDER BY [year]"
+                "r] <= @to_year) AND ([all_in_type_no] LIKE '本人%') GROUP BY [year] ORDER BY [year]"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(1).Parameters.Add("@family_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(1).Parameters.Add("@fami_pat_no", Global.System.Data.SqlDbType.Int)
@@ -182,7 +182,7 @@ Namespace moneyDataSetTableAdapters
             Me._commandCollection(2).Connection = Me.Connection
             Me._commandCollection(2).CommandText = "SELECT SUM(all_incomeno) AS all_incomeno, [year], SUM([values]) AS [values] FROM all_incomeyear_tbl "& _ 
                 "WHERE (family_no = @family_no) AND (fami_pat_no = @fami_pat_no) AND ([year] >= @from_year) AND ([yea"& _ 
-                "r] <= @to_year) AND ([all_in_type_no] LIKE N'配偶者%') GROUP BY [year] ORDER BY [year]"
+                "r] <= @to_year) AND ([all_in_type_no] LIKE '配偶者%') GROUP BY [year] ORDER BY [year]"
             Me._commandCollection(2).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(2).Parameters.Add("@family_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(2).Parameters.Add("@fami_pat_no", Global.System.Data.SqlDbType.Int)
@@ -191,8 +191,7 @@ Namespace moneyDataSetTableAdapters
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
-         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.[Select], true)>  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Overloads Overridable Function GetData(ByVal family_no As Integer, ByVal fami_pat_no As Integer) As moneyDataSet.all_incomeyear_tblDataTable
             Me.Adapter.SelectCommand = Me.CommandCollection(0)
             Me.Adapter.SelectCommand.Parameters(0).Value = CType(family_no,Integer)
@@ -203,8 +202,7 @@ Namespace moneyDataSetTableAdapters
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
-         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.[Select], false)>  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Overloads Overridable Function sum_val(ByVal family_no As Integer, ByVal fami_pat_no As Integer, ByVal from_year As Integer, ByVal to_year As Integer) As moneyDataSet.all_incomeyear_tblDataTable
             Me.Adapter.SelectCommand = Me.CommandCollection(1)
             Me.Adapter.SelectCommand.Parameters(0).Value = CType(family_no,Integer)
@@ -217,8 +215,7 @@ Namespace moneyDataSetTableAdapters
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
-         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.[Select], false)>  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Overloads Overridable Function sum_val1(ByVal family_no As Integer, ByVal fami_pat_no As Integer, ByVal from_year As Integer, ByVal to_year As Integer) As moneyDataSet.all_incomeyear_tblDataTable
             Me.Adapter.SelectCommand = Me.CommandCollection(2)
             Me.Adapter.SelectCommand.Parameters(0).Value = CType(family_no,Integer)
