@@ -1,0 +1,170 @@
+Imports System.Data.SqlServerCe
+Imports System.Reflection
+Imports System.Xml
+Imports App = MONEY_BALANCE_PLANNING.My
+
+''' <summary>
+''' J31〜J35: Form1 の出力ボタンは report\ のテンプレートに家族の数字を書き、output\ に保存して Excel で見せる。
+''' 教育費参考資料のボタンは report\ の PDF を開く。
+''' 家族1・パターン1 に配偶者と、反映が書く年ごとの行（本人の給与 2024 年 500 から毎年 10 ずつ、生活費 300）、
+''' 金融資産①800（複利 1%）、遺族年金の入力を入れて使う。
+''' </summary>
+Public Class ReportsTests
+    Implements IDisposable
+
+    '利用者が Excel を閉じる代わりに、ブックの画面を閉じる（出力は画面を閉じるまで待つ）
+    Private WithEvents excelCloser As New Timer With {.Interval = 200}
+
+    Public Sub New()
+        FreshDb()
+        AutoCloseMessages()
+        Exec("INSERT INTO fam_stru_tbl (family_no, fami_pat_no, fam_stru_no, fam_name, relation_mno, fam_birthday, fam_job, sex_mno, age) VALUES (1, 1, 2, '山田 花子', '配偶者', '1982/08/01', '会社員', '女', 41)")
+        Exec("INSERT INTO fin_asset_tbl (family_no, fami_pat_no, fin_asset_no, product_name, balance, cf_assign_no) VALUES (1, 1, 1, '普通預金', 800, '①')")
+        Exec("INSERT INTO all_income_tbl (family_no, fami_pat_no, all_income_no, all_in_type_no, growth_rate) VALUES (1, 1, 1, '本人給与・事業収入(1)', 2)")
+        Exec("INSERT INTO surpen_fai_tbl (family_no, fami_pat_no, surpen_fai_no, surpen_fai_fs_no, mon_ave_earn, ins_pension_age, mon_ave_earn2, ins_pension_age2, taxable) VALUES (1, 1, 1, '1', 30, 20, 35, 5, 'いいえ'), (1, 1, 2, '2', 25, 18, 28, 3, 'いいえ')")
+        Exec("UPDATE increase_budget_dep_tbl SET deposi_up_per1 = 1 WHERE family_no = 1 AND fami_pat_no = 1")
+        For y As Integer = 2024 To 2040
+            Exec("INSERT INTO all_incomeyear_tbl (family_no, fami_pat_no, all_incomeno, all_in_type_no, all_ins_fs_no, [year], [values]) VALUES (1, 1, 1, '本人給与・事業収入(1)', '1', " & y & ", " & (500 + (y - 2024) * 10) & ")")
+        Next
+        For y As Integer = 2024 To 2081
+            Exec("INSERT INTO paymentyear_tbl (family_no, fami_pat_no, payment_no, [year], [values]) VALUES (1, 1, 1, " & y & ", 300)")
+        Next
+        'ビルドは exe の隣に output\ を作る。テストでは exe の代わりにテストのフォルダ（report\ もここにある）を使う
+        Dim output As String = Path.Combine(AppPath, "output")
+        Directory.CreateDirectory(output)
+        For Each f As String In Directory.GetFiles(output, "*.xls")
+            File.Delete(f)
+        Next
+        excelCloser.Start()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        excelCloser.Stop()
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            f.Dispose()
+        Next
+    End Sub
+
+    Private Sub excelCloser_Tick(sender As Object, e As EventArgs) Handles excelCloser.Tick
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If f.GetType().Assembly.GetName().Name = "Microsoft.Office.Interop.Excel" Then f.Close()
+        Next
+    End Sub
+
+    Private Shared Sub Exec(ByVal sql As String)
+        Using conn As New SqlCeConnection(App.MySettings.Default.moneyConnectionString)
+            conn.Open()
+            Using cmd As New SqlCeCommand(sql, conn)
+                cmd.ExecuteNonQuery()
+            End Using
+        End Using
+    End Sub
+
+    Private Shared ReadOnly AppPath As String = AppDomain.CurrentDomain.BaseDirectory.TrimEnd(Path.DirectorySeparatorChar)
+
+    'Form2 の編集ボタンと同じく、家族・パターン番号を入れて開く。Load が apPath に入れる exe のフォルダは、
+    'テストではテストのフォルダにする
+    Private Shared Function OpenForm1() As Form1
+        Dim f As New Form1()
+        f.plan_sel_family_no.Text = "1"
+        f.sel_fami_pat_no.Text = "1"
+        f.Show()
+        Application.DoEvents()
+        GetType(Form1).GetField("apPath", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(f, AppPath)
+        Return f
+    End Function
+
+    Private Shared Function Book(ByVal file As String) As XmlDocument
+        Dim doc As New XmlDocument
+        doc.Load(Path.Combine(AppPath, "output", file))
+        Return doc
+    End Function
+
+    Private Shared Function Sheets(ByVal doc As XmlDocument) As List(Of XmlElement)
+        Return doc.DocumentElement.ChildNodes.OfType(Of XmlElement).Where(Function(x) x.LocalName = "Worksheet").ToList()
+    End Function
+
+    '書き出したブックの sheet 枚目の (row, col) の値（SpreadsheetML の Data の文字列、無ければ Nothing）
+    Private Shared Function Cell(ByVal doc As XmlDocument, ByVal sheet As Integer, ByVal row As Integer, ByVal col As Integer) As String
+        Const ss As String = "urn:schemas-microsoft-com:office:spreadsheet"
+        Dim r As Integer = 0
+        For Each rowNode As XmlElement In Sheets(doc)(sheet - 1).GetElementsByTagName("Row", ss)
+            r = If(rowNode.HasAttribute("Index", ss), CInt(rowNode.GetAttribute("Index", ss)), r + 1)
+            If r <> row Then Continue For
+            Dim c As Integer = 0
+            For Each cellNode As XmlElement In rowNode.GetElementsByTagName("Cell", ss)
+                c = If(cellNode.HasAttribute("Index", ss), CInt(cellNode.GetAttribute("Index", ss)), c + 1)
+                If c = col Then Return cellNode.InnerText
+            Next
+        Next
+        Return Nothing
+    End Function
+
+    <Fact>
+    Public Sub FlowStock_writes_years_net_flow_and_savings_to_output()
+        Dim f = OpenForm1()
+        f.flow_stock_btn.PerformClick()
+
+        Dim doc = Book("flow_stock.xls")
+        Assert.Equal("2024", Cell(doc, 1, 6, 2))
+        Assert.Equal("43", Cell(doc, 1, 6, 3))
+        Assert.Equal("200", Cell(doc, 1, 6, 4))   '収入 500 − 支出 300
+        Assert.Equal("800", Cell(doc, 1, 6, 5))   '金融資産①
+        Assert.Equal("1008", Cell(doc, 1, 7, 5))  '800 × 1.01 + 前年の収支 200
+    End Sub
+
+    <Fact>
+    Public Sub SavingGraph_on_the_living_plan_fills_the_cash_flow_sheet()
+        Dim f = OpenForm1()
+        f.saving_graph_btn.PerformClick()
+
+        Dim doc = Book("saving_graph.xls")
+        Assert.Equal({"キャッシュフロー表　現状", "収支グラフ　現状", "貯蓄残高推移グラフ　現状"},
+                     Sheets(doc).Select(Function(s) s.GetAttribute("Name", "urn:schemas-microsoft-com:office:spreadsheet")).ToArray())
+        Assert.Equal("山田 太郎 様", Cell(doc, 1, 1, 1))
+        Assert.Equal("2025", Cell(doc, 1, 5, 7))
+        Assert.Equal("510", Cell(doc, 1, 15, 7))  '本人給与
+        Assert.Equal("210", Cell(doc, 1, 36, 7))  '年間収支
+        Assert.Equal("1008", Cell(doc, 1, 38, 7)) '金融資産①
+    End Sub
+
+    <Fact>
+    Public Sub CashFlow_on_a_spouse_emergency_tab_prints_that_plan()
+        Dim f = OpenForm1()
+        f.main_program_tabcontrol.SelectedTab = f.subeme_future_lifeeve_tab
+        Application.DoEvents()
+        f.cash_flow_btn.PerformClick()
+
+        Dim doc = Book("cash_flow_s2.xls")
+        Assert.Equal("パターン1 パターン（配偶者万が一プラン）", Cell(doc, 1, 2, 1))
+        Assert.Equal("500", Cell(doc, 1, 15, 6))   '本人給与は続く
+        Assert.Equal("200", Cell(doc, 1, 40, 6))   '年間収支
+        Assert.Equal("9860", Cell(doc, 1, 24, 6))  '残り期間の収入 500 + 510 + … + 660
+        Assert.False(File.Exists(Path.Combine(AppPath, "output", "cash_flow.xls")))
+    End Sub
+
+    <Fact>
+    Public Sub Cover_writes_the_family_and_pattern_heading()
+        Dim f = OpenForm1()
+        f.Cover_btn.PerformClick()
+
+        Dim doc = Book("cover.xls")
+        Assert.Equal("山田 太郎 様", Cell(doc, 1, 8, 1))
+        Assert.Equal("パターン1 パターン", Cell(doc, 1, 10, 1))
+    End Sub
+
+    <Fact>
+    Public Sub Education_reference_button_opens_the_shipped_pdf()
+        Dim f = OpenForm1()
+        Dim pdf As String = Path.Combine(AppPath, "report", "教育費参考資料.pdf")
+        Assert.StartsWith("%PDF-", File.ReadAllText(pdf))
+
+        'Mono には PDF を開くアプリが無いので、Process.Start は見つけた PDF を開けず「アクセス拒否」(5) を返す。
+        'PDF が無ければ「ファイルが見つからない」(2) になる
+        Dim ex = Assert.ThrowsAny(Of Exception)(
+            Sub() GetType(Button).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.chi_edu_school_test_val_btn2, New Object() {EventArgs.Empty}))
+        Dim w32 = Assert.IsType(Of ComponentModel.Win32Exception)(If(ex.InnerException, ex))
+        Assert.Equal(5, w32.NativeErrorCode)
+    End Sub
+
+End Class
