@@ -7,6 +7,78 @@ Partial Class Form1
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponentPart3()
         '
+        'maineme_chi_edu_college_school_val6
+        '
+        Me.maineme_chi_edu_college_school_val6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_6BindingSource, "univ_school_val", True))
+        Me.maineme_chi_edu_college_school_val6.Location = New System.Drawing.Point(510, 19)
+        Me.maineme_chi_edu_college_school_val6.Name = "maineme_chi_edu_college_school_val6"
+        Me.maineme_chi_edu_college_school_val6.Size = New System.Drawing.Size(58, 19)
+        Me.maineme_chi_edu_college_school_val6.TabIndex = 17
+        '
+        'maineme_chi_edu_school_test_val_btn6
+        '
+        Me.maineme_chi_edu_school_test_val_btn6.Location = New System.Drawing.Point(620, 17)
+        Me.maineme_chi_edu_school_test_val_btn6.Name = "maineme_chi_edu_school_test_val_btn6"
+        Me.maineme_chi_edu_school_test_val_btn6.Size = New System.Drawing.Size(100, 23)
+        Me.maineme_chi_edu_school_test_val_btn6.TabIndex = 18
+        Me.maineme_chi_edu_school_test_val_btn6.Text = "教育費参考資料"
+        Me.maineme_chi_edu_school_test_val_btn6.UseVisualStyleBackColor = True
+        '
+        'maineme_chi_edu_school_type_panel6
+        '
+        Me.maineme_chi_edu_school_type_panel6.Controls.Add(Me.maineme_chi_edu_area_mno6)
+        Me.maineme_chi_edu_school_type_panel6.Controls.Add(Me.maineme_chi_edu_area_label6)
+        Me.maineme_chi_edu_school_type_panel6.Controls.Add(Me.maineme_chi_edu_study_mno6)
+        Me.maineme_chi_edu_school_type_panel6.Controls.Add(Me.maineme_chi_edu_colleges_label6)
+        Me.maineme_chi_edu_school_type_panel6.Controls.Add(Me.maineme_chi_edu_college_mno6)
+        Me.maineme_chi_edu_school_type_panel6.Controls.Add(Me.maineme_chi_edu_high_school_mno6)
+        Me.maineme_chi_edu_school_type_panel6.Controls.Add(Me.maineme_chi_edu_mid_school_mno6)
+        Me.maineme_chi_edu_school_type_panel6.Controls.Add(Me.maineme_chi_edu_ele_school_mno6)
+        Me.maineme_chi_edu_school_type_panel6.Controls.Add(Me.maineme_chi_edu_kind_school_mno6)
+        Me.maineme_chi_edu_school_type_panel6.Controls.Add(Me.maineme_chi_edu_school_type_label6)
+        Me.maineme_chi_edu_school_type_panel6.Controls.Add(Me.maineme_chi_edu_college_label6)
+        Me.maineme_chi_edu_school_type_panel6.Controls.Add(Me.maineme_chi_edu_high_school_label6)
+        Me.maineme_chi_edu_school_type_panel6.Controls.Add(Me.maineme_chi_edu_mid_school_label6)
+        Me.maineme_chi_edu_school_type_panel6.Controls.Add(Me.maineme_chi_edu_ele_school_label6)
+        Me.maineme_chi_edu_school_type_panel6.Controls.Add(Me.maineme_chi_edu_kind_school_label6)
+        Me.maineme_chi_edu_school_type_panel6.Location = New System.Drawing.Point(3, 26)
+        Me.maineme_chi_edu_school_type_panel6.Name = "maineme_chi_edu_school_type_panel6"
+        Me.maineme_chi_edu_school_type_panel6.Size = New System.Drawing.Size(947, 46)
+        Me.maineme_chi_edu_school_type_panel6.TabIndex = 10
+        '
+        'maineme_chi_edu_area_mno6
+        '
+        Me.maineme_chi_edu_area_mno6.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_6BindingSource, "area_mno", True))
+        Me.maineme_chi_edu_area_mno6.DataSource = Me.Areamst51BindingSource
+        Me.maineme_chi_edu_area_mno6.DisplayMember = "area_name"
+        Me.maineme_chi_edu_area_mno6.FormattingEnabled = True
+        Me.maineme_chi_edu_area_mno6.Location = New System.Drawing.Point(730, 19)
+        Me.maineme_chi_edu_area_mno6.Name = "maineme_chi_edu_area_mno6"
+        Me.maineme_chi_edu_area_mno6.Size = New System.Drawing.Size(100, 20)
+        Me.maineme_chi_edu_area_mno6.TabIndex = 0
+        Me.maineme_chi_edu_area_mno6.ValueMember = "area_name"
+        '
+        'maineme_chi_edu_area_label6
+        '
+        Me.maineme_chi_edu_area_label6.AutoSize = True
+        Me.maineme_chi_edu_area_label6.Location = New System.Drawing.Point(730, 3)
+        Me.maineme_chi_edu_area_label6.Name = "maineme_chi_edu_area_label6"
+        Me.maineme_chi_edu_area_label6.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_area_label6.TabIndex = 1
+        Me.maineme_chi_edu_area_label6.Text = "住まい"
+        '
+        'maineme_chi_edu_study_mno6
+        '
+        Me.maineme_chi_edu_study_mno6.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_6BindingSource, "study_mno", True))
+        Me.maineme_chi_edu_study_mno6.DataSource = Me.Studymst51BindingSource
+        Me.maineme_chi_edu_study_mno6.DisplayMember = "study_name"
+        Me.maineme_chi_edu_study_mno6.FormattingEnabled = True
+        Me.maineme_chi_edu_study_mno6.Location = New System.Drawing.Point(620, 19)
+        Me.maineme_chi_edu_study_mno6.Name = "maineme_chi_edu_study_mno6"
+        Me.maineme_chi_edu_study_mno6.Size = New System.Drawing.Size(100, 20)
+        Me.maineme_chi_edu_study_mno6.TabIndex = 2
+        Me.maineme_chi_edu_study_mno6.ValueMember = "study_name"
+        '
         'maineme_chi_edu_colleges_label6
         '
         Me.maineme_chi_edu_colleges_label6.AutoSize = True
@@ -26,6 +98,7 @@ Partial Class Form1
         Me.maineme_chi_edu_college_mno6.Name = "maineme_chi_edu_college_mno6"
         Me.maineme_chi_edu_college_mno6.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_college_mno6.TabIndex = 4
+        Me.maineme_chi_edu_college_mno6.ValueMember = "collenge_name"
         '
         'maineme_chi_edu_high_school_mno6
         '
@@ -37,6 +110,7 @@ Partial Class Form1
         Me.maineme_chi_edu_high_school_mno6.Name = "maineme_chi_edu_high_school_mno6"
         Me.maineme_chi_edu_high_school_mno6.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_high_school_mno6.TabIndex = 5
+        Me.maineme_chi_edu_high_school_mno6.ValueMember = "school_name"
         '
         'maineme_chi_edu_mid_school_mno6
         '
@@ -48,6 +122,7 @@ Partial Class Form1
         Me.maineme_chi_edu_mid_school_mno6.Name = "maineme_chi_edu_mid_school_mno6"
         Me.maineme_chi_edu_mid_school_mno6.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_mid_school_mno6.TabIndex = 6
+        Me.maineme_chi_edu_mid_school_mno6.ValueMember = "school_name"
         '
         'maineme_chi_edu_ele_school_mno6
         '
@@ -59,6 +134,7 @@ Partial Class Form1
         Me.maineme_chi_edu_ele_school_mno6.Name = "maineme_chi_edu_ele_school_mno6"
         Me.maineme_chi_edu_ele_school_mno6.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_ele_school_mno6.TabIndex = 7
+        Me.maineme_chi_edu_ele_school_mno6.ValueMember = "school_name"
         '
         'maineme_chi_edu_kind_school_mno6
         '
@@ -70,6 +146,7 @@ Partial Class Form1
         Me.maineme_chi_edu_kind_school_mno6.Name = "maineme_chi_edu_kind_school_mno6"
         Me.maineme_chi_edu_kind_school_mno6.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_kind_school_mno6.TabIndex = 8
+        Me.maineme_chi_edu_kind_school_mno6.ValueMember = "school_name"
         '
         'maineme_chi_edu_school_type_label6
         '
@@ -470,6 +547,7 @@ Partial Class Form1
         Me.maineme_chi_edu_area_mno5.Name = "maineme_chi_edu_area_mno5"
         Me.maineme_chi_edu_area_mno5.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_area_mno5.TabIndex = 0
+        Me.maineme_chi_edu_area_mno5.ValueMember = "area_name"
         '
         'maineme_chi_edu_area_label5
         '
@@ -490,6 +568,7 @@ Partial Class Form1
         Me.maineme_chi_edu_study_mno5.Name = "maineme_chi_edu_study_mno5"
         Me.maineme_chi_edu_study_mno5.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_study_mno5.TabIndex = 2
+        Me.maineme_chi_edu_study_mno5.ValueMember = "study_name"
         '
         'maineme_chi_edu_colleges_label5
         '
@@ -510,6 +589,7 @@ Partial Class Form1
         Me.maineme_chi_edu_college_mno5.Name = "maineme_chi_edu_college_mno5"
         Me.maineme_chi_edu_college_mno5.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_college_mno5.TabIndex = 4
+        Me.maineme_chi_edu_college_mno5.ValueMember = "collenge_name"
         '
         'maineme_chi_edu_high_school_mno5
         '
@@ -521,6 +601,7 @@ Partial Class Form1
         Me.maineme_chi_edu_high_school_mno5.Name = "maineme_chi_edu_high_school_mno5"
         Me.maineme_chi_edu_high_school_mno5.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_high_school_mno5.TabIndex = 5
+        Me.maineme_chi_edu_high_school_mno5.ValueMember = "school_name"
         '
         'maineme_chi_edu_mid_school_mno5
         '
@@ -532,6 +613,7 @@ Partial Class Form1
         Me.maineme_chi_edu_mid_school_mno5.Name = "maineme_chi_edu_mid_school_mno5"
         Me.maineme_chi_edu_mid_school_mno5.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_mid_school_mno5.TabIndex = 6
+        Me.maineme_chi_edu_mid_school_mno5.ValueMember = "school_name"
         '
         'maineme_chi_edu_ele_school_mno5
         '
@@ -543,6 +625,7 @@ Partial Class Form1
         Me.maineme_chi_edu_ele_school_mno5.Name = "maineme_chi_edu_ele_school_mno5"
         Me.maineme_chi_edu_ele_school_mno5.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_ele_school_mno5.TabIndex = 7
+        Me.maineme_chi_edu_ele_school_mno5.ValueMember = "school_name"
         '
         'maineme_chi_edu_kind_school_mno5
         '
@@ -554,6 +637,7 @@ Partial Class Form1
         Me.maineme_chi_edu_kind_school_mno5.Name = "maineme_chi_edu_kind_school_mno5"
         Me.maineme_chi_edu_kind_school_mno5.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_kind_school_mno5.TabIndex = 8
+        Me.maineme_chi_edu_kind_school_mno5.ValueMember = "school_name"
         '
         'maineme_chi_edu_school_type_label5
         '
@@ -954,6 +1038,7 @@ Partial Class Form1
         Me.maineme_chi_edu_area_mno4.Name = "maineme_chi_edu_area_mno4"
         Me.maineme_chi_edu_area_mno4.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_area_mno4.TabIndex = 0
+        Me.maineme_chi_edu_area_mno4.ValueMember = "area_name"
         '
         'maineme_chi_edu_area_label4
         '
@@ -974,6 +1059,7 @@ Partial Class Form1
         Me.maineme_chi_edu_study_mno4.Name = "maineme_chi_edu_study_mno4"
         Me.maineme_chi_edu_study_mno4.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_study_mno4.TabIndex = 2
+        Me.maineme_chi_edu_study_mno4.ValueMember = "study_name"
         '
         'maineme_chi_edu_colleges_label4
         '
@@ -994,6 +1080,7 @@ Partial Class Form1
         Me.maineme_chi_edu_college_mno4.Name = "maineme_chi_edu_college_mno4"
         Me.maineme_chi_edu_college_mno4.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_college_mno4.TabIndex = 4
+        Me.maineme_chi_edu_college_mno4.ValueMember = "collenge_name"
         '
         'maineme_chi_edu_high_school_mno4
         '
@@ -1005,6 +1092,7 @@ Partial Class Form1
         Me.maineme_chi_edu_high_school_mno4.Name = "maineme_chi_edu_high_school_mno4"
         Me.maineme_chi_edu_high_school_mno4.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_high_school_mno4.TabIndex = 5
+        Me.maineme_chi_edu_high_school_mno4.ValueMember = "school_name"
         '
         'maineme_chi_edu_mid_school_mno4
         '
@@ -1016,6 +1104,7 @@ Partial Class Form1
         Me.maineme_chi_edu_mid_school_mno4.Name = "maineme_chi_edu_mid_school_mno4"
         Me.maineme_chi_edu_mid_school_mno4.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_mid_school_mno4.TabIndex = 6
+        Me.maineme_chi_edu_mid_school_mno4.ValueMember = "school_name"
         '
         'maineme_chi_edu_ele_school_mno4
         '
@@ -1027,6 +1116,7 @@ Partial Class Form1
         Me.maineme_chi_edu_ele_school_mno4.Name = "maineme_chi_edu_ele_school_mno4"
         Me.maineme_chi_edu_ele_school_mno4.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_ele_school_mno4.TabIndex = 7
+        Me.maineme_chi_edu_ele_school_mno4.ValueMember = "school_name"
         '
         'maineme_chi_edu_kind_school_mno4
         '
@@ -1038,6 +1128,7 @@ Partial Class Form1
         Me.maineme_chi_edu_kind_school_mno4.Name = "maineme_chi_edu_kind_school_mno4"
         Me.maineme_chi_edu_kind_school_mno4.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_kind_school_mno4.TabIndex = 8
+        Me.maineme_chi_edu_kind_school_mno4.ValueMember = "school_name"
         '
         'maineme_chi_edu_school_type_label4
         '
@@ -1438,6 +1529,7 @@ Partial Class Form1
         Me.maineme_chi_edu_area_mno3.Name = "maineme_chi_edu_area_mno3"
         Me.maineme_chi_edu_area_mno3.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_area_mno3.TabIndex = 0
+        Me.maineme_chi_edu_area_mno3.ValueMember = "area_name"
         '
         'maineme_chi_edu_area_label3
         '
@@ -1458,6 +1550,7 @@ Partial Class Form1
         Me.maineme_chi_edu_study_mno3.Name = "maineme_chi_edu_study_mno3"
         Me.maineme_chi_edu_study_mno3.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_study_mno3.TabIndex = 2
+        Me.maineme_chi_edu_study_mno3.ValueMember = "study_name"
         '
         'maineme_chi_edu_colleges_label3
         '
@@ -1478,6 +1571,7 @@ Partial Class Form1
         Me.maineme_chi_edu_college_mno3.Name = "maineme_chi_edu_college_mno3"
         Me.maineme_chi_edu_college_mno3.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_college_mno3.TabIndex = 4
+        Me.maineme_chi_edu_college_mno3.ValueMember = "collenge_name"
         '
         'maineme_chi_edu_high_school_mno3
         '
@@ -1489,6 +1583,7 @@ Partial Class Form1
         Me.maineme_chi_edu_high_school_mno3.Name = "maineme_chi_edu_high_school_mno3"
         Me.maineme_chi_edu_high_school_mno3.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_high_school_mno3.TabIndex = 5
+        Me.maineme_chi_edu_high_school_mno3.ValueMember = "school_name"
         '
         'maineme_chi_edu_mid_school_mno3
         '
@@ -1500,6 +1595,7 @@ Partial Class Form1
         Me.maineme_chi_edu_mid_school_mno3.Name = "maineme_chi_edu_mid_school_mno3"
         Me.maineme_chi_edu_mid_school_mno3.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_mid_school_mno3.TabIndex = 6
+        Me.maineme_chi_edu_mid_school_mno3.ValueMember = "school_name"
         '
         'maineme_chi_edu_ele_school_mno3
         '
@@ -1511,6 +1607,7 @@ Partial Class Form1
         Me.maineme_chi_edu_ele_school_mno3.Name = "maineme_chi_edu_ele_school_mno3"
         Me.maineme_chi_edu_ele_school_mno3.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_ele_school_mno3.TabIndex = 7
+        Me.maineme_chi_edu_ele_school_mno3.ValueMember = "school_name"
         '
         'maineme_chi_edu_kind_school_mno3
         '
@@ -1522,6 +1619,7 @@ Partial Class Form1
         Me.maineme_chi_edu_kind_school_mno3.Name = "maineme_chi_edu_kind_school_mno3"
         Me.maineme_chi_edu_kind_school_mno3.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_kind_school_mno3.TabIndex = 8
+        Me.maineme_chi_edu_kind_school_mno3.ValueMember = "school_name"
         '
         'maineme_chi_edu_school_type_label3
         '
@@ -1922,6 +2020,7 @@ Partial Class Form1
         Me.maineme_chi_edu_area_mno2.Name = "maineme_chi_edu_area_mno2"
         Me.maineme_chi_edu_area_mno2.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_area_mno2.TabIndex = 0
+        Me.maineme_chi_edu_area_mno2.ValueMember = "area_name"
         '
         'maineme_chi_edu_area_label2
         '
@@ -1942,6 +2041,7 @@ Partial Class Form1
         Me.maineme_chi_edu_study_mno2.Name = "maineme_chi_edu_study_mno2"
         Me.maineme_chi_edu_study_mno2.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_study_mno2.TabIndex = 2
+        Me.maineme_chi_edu_study_mno2.ValueMember = "study_name"
         '
         'maineme_chi_edu_colleges_label2
         '
@@ -1962,6 +2062,7 @@ Partial Class Form1
         Me.maineme_chi_edu_college_mno2.Name = "maineme_chi_edu_college_mno2"
         Me.maineme_chi_edu_college_mno2.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_college_mno2.TabIndex = 4
+        Me.maineme_chi_edu_college_mno2.ValueMember = "collenge_name"
         '
         'maineme_chi_edu_high_school_mno2
         '
@@ -1973,6 +2074,7 @@ Partial Class Form1
         Me.maineme_chi_edu_high_school_mno2.Name = "maineme_chi_edu_high_school_mno2"
         Me.maineme_chi_edu_high_school_mno2.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_high_school_mno2.TabIndex = 5
+        Me.maineme_chi_edu_high_school_mno2.ValueMember = "school_name"
         '
         'maineme_chi_edu_mid_school_mno2
         '
@@ -1984,6 +2086,7 @@ Partial Class Form1
         Me.maineme_chi_edu_mid_school_mno2.Name = "maineme_chi_edu_mid_school_mno2"
         Me.maineme_chi_edu_mid_school_mno2.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_mid_school_mno2.TabIndex = 6
+        Me.maineme_chi_edu_mid_school_mno2.ValueMember = "school_name"
         '
         'maineme_chi_edu_ele_school_mno2
         '
@@ -1995,6 +2098,7 @@ Partial Class Form1
         Me.maineme_chi_edu_ele_school_mno2.Name = "maineme_chi_edu_ele_school_mno2"
         Me.maineme_chi_edu_ele_school_mno2.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_ele_school_mno2.TabIndex = 7
+        Me.maineme_chi_edu_ele_school_mno2.ValueMember = "school_name"
         '
         'maineme_chi_edu_kind_school_mno2
         '
@@ -2006,6 +2110,7 @@ Partial Class Form1
         Me.maineme_chi_edu_kind_school_mno2.Name = "maineme_chi_edu_kind_school_mno2"
         Me.maineme_chi_edu_kind_school_mno2.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_kind_school_mno2.TabIndex = 8
+        Me.maineme_chi_edu_kind_school_mno2.ValueMember = "school_name"
         '
         'maineme_chi_edu_school_type_label2
         '
@@ -2406,6 +2511,7 @@ Partial Class Form1
         Me.maineme_chi_edu_area_mno1.Name = "maineme_chi_edu_area_mno1"
         Me.maineme_chi_edu_area_mno1.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_area_mno1.TabIndex = 0
+        Me.maineme_chi_edu_area_mno1.ValueMember = "area_name"
         '
         'maineme_chi_edu_area_label1
         '
@@ -2426,6 +2532,7 @@ Partial Class Form1
         Me.maineme_chi_edu_study_mno1.Name = "maineme_chi_edu_study_mno1"
         Me.maineme_chi_edu_study_mno1.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_study_mno1.TabIndex = 2
+        Me.maineme_chi_edu_study_mno1.ValueMember = "study_name"
         '
         'maineme_chi_edu_colleges_label1
         '
@@ -2446,6 +2553,7 @@ Partial Class Form1
         Me.maineme_chi_edu_college_mno1.Name = "maineme_chi_edu_college_mno1"
         Me.maineme_chi_edu_college_mno1.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_college_mno1.TabIndex = 4
+        Me.maineme_chi_edu_college_mno1.ValueMember = "collenge_name"
         '
         'maineme_chi_edu_high_school_mno1
         '
@@ -2457,6 +2565,7 @@ Partial Class Form1
         Me.maineme_chi_edu_high_school_mno1.Name = "maineme_chi_edu_high_school_mno1"
         Me.maineme_chi_edu_high_school_mno1.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_high_school_mno1.TabIndex = 5
+        Me.maineme_chi_edu_high_school_mno1.ValueMember = "school_name"
         '
         'maineme_chi_edu_mid_school_mno1
         '
@@ -2468,6 +2577,7 @@ Partial Class Form1
         Me.maineme_chi_edu_mid_school_mno1.Name = "maineme_chi_edu_mid_school_mno1"
         Me.maineme_chi_edu_mid_school_mno1.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_mid_school_mno1.TabIndex = 6
+        Me.maineme_chi_edu_mid_school_mno1.ValueMember = "school_name"
         '
         'maineme_chi_edu_ele_school_mno1
         '
@@ -2479,6 +2589,7 @@ Partial Class Form1
         Me.maineme_chi_edu_ele_school_mno1.Name = "maineme_chi_edu_ele_school_mno1"
         Me.maineme_chi_edu_ele_school_mno1.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_ele_school_mno1.TabIndex = 7
+        Me.maineme_chi_edu_ele_school_mno1.ValueMember = "school_name"
         '
         'maineme_chi_edu_kind_school_mno1
         '
@@ -2490,6 +2601,7 @@ Partial Class Form1
         Me.maineme_chi_edu_kind_school_mno1.Name = "maineme_chi_edu_kind_school_mno1"
         Me.maineme_chi_edu_kind_school_mno1.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_kind_school_mno1.TabIndex = 8
+        Me.maineme_chi_edu_kind_school_mno1.ValueMember = "school_name"
         '
         'maineme_chi_edu_school_type_label1
         '
@@ -3124,6 +3236,7 @@ Partial Class Form1
         Me.subeme_durable_goods_chg_combo.Name = "subeme_durable_goods_chg_combo"
         Me.subeme_durable_goods_chg_combo.Size = New System.Drawing.Size(100, 20)
         Me.subeme_durable_goods_chg_combo.TabIndex = 2
+        Me.subeme_durable_goods_chg_combo.ValueMember = "change_name"
         '
         'subeme_durable_goods_datalist
         '
@@ -3299,6 +3412,7 @@ Partial Class Form1
         Me.subeme_leisure_chg_combo.Name = "subeme_leisure_chg_combo"
         Me.subeme_leisure_chg_combo.Size = New System.Drawing.Size(100, 20)
         Me.subeme_leisure_chg_combo.TabIndex = 2
+        Me.subeme_leisure_chg_combo.ValueMember = "change_name"
         '
         'subeme_leisure_datalist
         '
@@ -3474,6 +3588,7 @@ Partial Class Form1
         Me.subeme_second_life_chg_combo.Name = "subeme_second_life_chg_combo"
         Me.subeme_second_life_chg_combo.Size = New System.Drawing.Size(100, 20)
         Me.subeme_second_life_chg_combo.TabIndex = 2
+        Me.subeme_second_life_chg_combo.ValueMember = "change_name"
         '
         'subeme_second_life_datalist
         '
@@ -3610,6 +3725,7 @@ Partial Class Form1
         Me.subeme_arrd_found_combo.Name = "subeme_arrd_found_combo"
         Me.subeme_arrd_found_combo.Size = New System.Drawing.Size(100, 20)
         Me.subeme_arrd_found_combo.TabIndex = 1
+        Me.subeme_arrd_found_combo.ValueMember = "prepara_name"
         '
         'subeme_arrd_found
         '
@@ -4005,6 +4121,7 @@ Partial Class Form1
         Me.subeme_chi_edu_area_mno8.Name = "subeme_chi_edu_area_mno8"
         Me.subeme_chi_edu_area_mno8.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_area_mno8.TabIndex = 0
+        Me.subeme_chi_edu_area_mno8.ValueMember = "area_name"
         '
         'subeme_chi_edu_area_label8
         '
@@ -4025,6 +4142,7 @@ Partial Class Form1
         Me.subeme_chi_edu_study_mno8.Name = "subeme_chi_edu_study_mno8"
         Me.subeme_chi_edu_study_mno8.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_study_mno8.TabIndex = 2
+        Me.subeme_chi_edu_study_mno8.ValueMember = "study_name"
         '
         'subeme_chi_edu_colleges_label8
         '
@@ -4045,6 +4163,7 @@ Partial Class Form1
         Me.subeme_chi_edu_college_mno8.Name = "subeme_chi_edu_college_mno8"
         Me.subeme_chi_edu_college_mno8.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_college_mno8.TabIndex = 4
+        Me.subeme_chi_edu_college_mno8.ValueMember = "collenge_name"
         '
         'subeme_chi_edu_high_school_mno8
         '
@@ -4056,6 +4175,7 @@ Partial Class Form1
         Me.subeme_chi_edu_high_school_mno8.Name = "subeme_chi_edu_high_school_mno8"
         Me.subeme_chi_edu_high_school_mno8.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_high_school_mno8.TabIndex = 5
+        Me.subeme_chi_edu_high_school_mno8.ValueMember = "school_name"
         '
         'subeme_chi_edu_mid_school_mno8
         '
@@ -4067,6 +4187,7 @@ Partial Class Form1
         Me.subeme_chi_edu_mid_school_mno8.Name = "subeme_chi_edu_mid_school_mno8"
         Me.subeme_chi_edu_mid_school_mno8.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_mid_school_mno8.TabIndex = 6
+        Me.subeme_chi_edu_mid_school_mno8.ValueMember = "school_name"
         '
         'subeme_chi_edu_ele_school_mno8
         '
@@ -4078,6 +4199,7 @@ Partial Class Form1
         Me.subeme_chi_edu_ele_school_mno8.Name = "subeme_chi_edu_ele_school_mno8"
         Me.subeme_chi_edu_ele_school_mno8.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_ele_school_mno8.TabIndex = 7
+        Me.subeme_chi_edu_ele_school_mno8.ValueMember = "school_name"
         '
         'subeme_chi_edu_kind_school_mno8
         '
@@ -4089,6 +4211,7 @@ Partial Class Form1
         Me.subeme_chi_edu_kind_school_mno8.Name = "subeme_chi_edu_kind_school_mno8"
         Me.subeme_chi_edu_kind_school_mno8.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_kind_school_mno8.TabIndex = 8
+        Me.subeme_chi_edu_kind_school_mno8.ValueMember = "school_name"
         '
         'subeme_chi_edu_school_type_label8
         '
@@ -4489,6 +4612,7 @@ Partial Class Form1
         Me.subeme_chi_edu_area_mno7.Name = "subeme_chi_edu_area_mno7"
         Me.subeme_chi_edu_area_mno7.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_area_mno7.TabIndex = 0
+        Me.subeme_chi_edu_area_mno7.ValueMember = "area_name"
         '
         'subeme_chi_edu_area_label7
         '
@@ -4509,6 +4633,7 @@ Partial Class Form1
         Me.subeme_chi_edu_study_mno7.Name = "subeme_chi_edu_study_mno7"
         Me.subeme_chi_edu_study_mno7.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_study_mno7.TabIndex = 2
+        Me.subeme_chi_edu_study_mno7.ValueMember = "study_name"
         '
         'subeme_chi_edu_colleges_label7
         '
@@ -4529,6 +4654,7 @@ Partial Class Form1
         Me.subeme_chi_edu_college_mno7.Name = "subeme_chi_edu_college_mno7"
         Me.subeme_chi_edu_college_mno7.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_college_mno7.TabIndex = 4
+        Me.subeme_chi_edu_college_mno7.ValueMember = "collenge_name"
         '
         'subeme_chi_edu_high_school_mno7
         '
@@ -4540,6 +4666,7 @@ Partial Class Form1
         Me.subeme_chi_edu_high_school_mno7.Name = "subeme_chi_edu_high_school_mno7"
         Me.subeme_chi_edu_high_school_mno7.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_high_school_mno7.TabIndex = 5
+        Me.subeme_chi_edu_high_school_mno7.ValueMember = "school_name"
         '
         'subeme_chi_edu_mid_school_mno7
         '
@@ -4551,6 +4678,7 @@ Partial Class Form1
         Me.subeme_chi_edu_mid_school_mno7.Name = "subeme_chi_edu_mid_school_mno7"
         Me.subeme_chi_edu_mid_school_mno7.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_mid_school_mno7.TabIndex = 6
+        Me.subeme_chi_edu_mid_school_mno7.ValueMember = "school_name"
         '
         'subeme_chi_edu_ele_school_mno7
         '
@@ -4562,6 +4690,7 @@ Partial Class Form1
         Me.subeme_chi_edu_ele_school_mno7.Name = "subeme_chi_edu_ele_school_mno7"
         Me.subeme_chi_edu_ele_school_mno7.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_ele_school_mno7.TabIndex = 7
+        Me.subeme_chi_edu_ele_school_mno7.ValueMember = "school_name"
         '
         'subeme_chi_edu_kind_school_mno7
         '
@@ -4573,6 +4702,7 @@ Partial Class Form1
         Me.subeme_chi_edu_kind_school_mno7.Name = "subeme_chi_edu_kind_school_mno7"
         Me.subeme_chi_edu_kind_school_mno7.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_kind_school_mno7.TabIndex = 8
+        Me.subeme_chi_edu_kind_school_mno7.ValueMember = "school_name"
         '
         'subeme_chi_edu_school_type_label7
         '
@@ -4973,6 +5103,7 @@ Partial Class Form1
         Me.subeme_chi_edu_area_mno6.Name = "subeme_chi_edu_area_mno6"
         Me.subeme_chi_edu_area_mno6.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_area_mno6.TabIndex = 0
+        Me.subeme_chi_edu_area_mno6.ValueMember = "area_name"
         '
         'subeme_chi_edu_area_label6
         '
@@ -4993,6 +5124,7 @@ Partial Class Form1
         Me.subeme_chi_edu_study_mno6.Name = "subeme_chi_edu_study_mno6"
         Me.subeme_chi_edu_study_mno6.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_study_mno6.TabIndex = 2
+        Me.subeme_chi_edu_study_mno6.ValueMember = "study_name"
         '
         'subeme_chi_edu_colleges_label6
         '
@@ -5013,6 +5145,7 @@ Partial Class Form1
         Me.subeme_chi_edu_college_mno6.Name = "subeme_chi_edu_college_mno6"
         Me.subeme_chi_edu_college_mno6.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_college_mno6.TabIndex = 4
+        Me.subeme_chi_edu_college_mno6.ValueMember = "collenge_name"
         '
         'subeme_chi_edu_high_school_mno6
         '
@@ -5024,6 +5157,7 @@ Partial Class Form1
         Me.subeme_chi_edu_high_school_mno6.Name = "subeme_chi_edu_high_school_mno6"
         Me.subeme_chi_edu_high_school_mno6.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_high_school_mno6.TabIndex = 5
+        Me.subeme_chi_edu_high_school_mno6.ValueMember = "school_name"
         '
         'subeme_chi_edu_mid_school_mno6
         '
@@ -5035,6 +5169,7 @@ Partial Class Form1
         Me.subeme_chi_edu_mid_school_mno6.Name = "subeme_chi_edu_mid_school_mno6"
         Me.subeme_chi_edu_mid_school_mno6.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_mid_school_mno6.TabIndex = 6
+        Me.subeme_chi_edu_mid_school_mno6.ValueMember = "school_name"
         '
         'subeme_chi_edu_ele_school_mno6
         '
@@ -5046,6 +5181,7 @@ Partial Class Form1
         Me.subeme_chi_edu_ele_school_mno6.Name = "subeme_chi_edu_ele_school_mno6"
         Me.subeme_chi_edu_ele_school_mno6.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_ele_school_mno6.TabIndex = 7
+        Me.subeme_chi_edu_ele_school_mno6.ValueMember = "school_name"
         '
         'subeme_chi_edu_kind_school_mno6
         '
@@ -5057,6 +5193,7 @@ Partial Class Form1
         Me.subeme_chi_edu_kind_school_mno6.Name = "subeme_chi_edu_kind_school_mno6"
         Me.subeme_chi_edu_kind_school_mno6.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_kind_school_mno6.TabIndex = 8
+        Me.subeme_chi_edu_kind_school_mno6.ValueMember = "school_name"
         '
         'subeme_chi_edu_school_type_label6
         '
@@ -5457,6 +5594,7 @@ Partial Class Form1
         Me.subeme_chi_edu_area_mno5.Name = "subeme_chi_edu_area_mno5"
         Me.subeme_chi_edu_area_mno5.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_area_mno5.TabIndex = 0
+        Me.subeme_chi_edu_area_mno5.ValueMember = "area_name"
         '
         'subeme_chi_edu_area_label5
         '
@@ -5477,6 +5615,7 @@ Partial Class Form1
         Me.subeme_chi_edu_study_mno5.Name = "subeme_chi_edu_study_mno5"
         Me.subeme_chi_edu_study_mno5.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_study_mno5.TabIndex = 2
+        Me.subeme_chi_edu_study_mno5.ValueMember = "study_name"
         '
         'subeme_chi_edu_colleges_label5
         '
@@ -5497,6 +5636,7 @@ Partial Class Form1
         Me.subeme_chi_edu_college_mno5.Name = "subeme_chi_edu_college_mno5"
         Me.subeme_chi_edu_college_mno5.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_college_mno5.TabIndex = 4
+        Me.subeme_chi_edu_college_mno5.ValueMember = "collenge_name"
         '
         'subeme_chi_edu_high_school_mno5
         '
@@ -5508,6 +5648,7 @@ Partial Class Form1
         Me.subeme_chi_edu_high_school_mno5.Name = "subeme_chi_edu_high_school_mno5"
         Me.subeme_chi_edu_high_school_mno5.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_high_school_mno5.TabIndex = 5
+        Me.subeme_chi_edu_high_school_mno5.ValueMember = "school_name"
         '
         'subeme_chi_edu_mid_school_mno5
         '
@@ -5519,6 +5660,7 @@ Partial Class Form1
         Me.subeme_chi_edu_mid_school_mno5.Name = "subeme_chi_edu_mid_school_mno5"
         Me.subeme_chi_edu_mid_school_mno5.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_mid_school_mno5.TabIndex = 6
+        Me.subeme_chi_edu_mid_school_mno5.ValueMember = "school_name"
         '
         'subeme_chi_edu_ele_school_mno5
         '
@@ -5530,6 +5672,7 @@ Partial Class Form1
         Me.subeme_chi_edu_ele_school_mno5.Name = "subeme_chi_edu_ele_school_mno5"
         Me.subeme_chi_edu_ele_school_mno5.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_ele_school_mno5.TabIndex = 7
+        Me.subeme_chi_edu_ele_school_mno5.ValueMember = "school_name"
         '
         'subeme_chi_edu_kind_school_mno5
         '
@@ -5541,6 +5684,7 @@ Partial Class Form1
         Me.subeme_chi_edu_kind_school_mno5.Name = "subeme_chi_edu_kind_school_mno5"
         Me.subeme_chi_edu_kind_school_mno5.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_kind_school_mno5.TabIndex = 8
+        Me.subeme_chi_edu_kind_school_mno5.ValueMember = "school_name"
         '
         'subeme_chi_edu_school_type_label5
         '
@@ -5941,6 +6085,7 @@ Partial Class Form1
         Me.subeme_chi_edu_area_mno4.Name = "subeme_chi_edu_area_mno4"
         Me.subeme_chi_edu_area_mno4.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_area_mno4.TabIndex = 0
+        Me.subeme_chi_edu_area_mno4.ValueMember = "area_name"
         '
         'subeme_chi_edu_area_label4
         '
@@ -5961,6 +6106,7 @@ Partial Class Form1
         Me.subeme_chi_edu_study_mno4.Name = "subeme_chi_edu_study_mno4"
         Me.subeme_chi_edu_study_mno4.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_study_mno4.TabIndex = 2
+        Me.subeme_chi_edu_study_mno4.ValueMember = "study_name"
         '
         'subeme_chi_edu_colleges_label4
         '
@@ -5981,6 +6127,7 @@ Partial Class Form1
         Me.subeme_chi_edu_college_mno4.Name = "subeme_chi_edu_college_mno4"
         Me.subeme_chi_edu_college_mno4.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_college_mno4.TabIndex = 4
+        Me.subeme_chi_edu_college_mno4.ValueMember = "collenge_name"
         '
         'subeme_chi_edu_high_school_mno4
         '
@@ -5992,6 +6139,7 @@ Partial Class Form1
         Me.subeme_chi_edu_high_school_mno4.Name = "subeme_chi_edu_high_school_mno4"
         Me.subeme_chi_edu_high_school_mno4.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_high_school_mno4.TabIndex = 5
+        Me.subeme_chi_edu_high_school_mno4.ValueMember = "school_name"
         '
         'subeme_chi_edu_mid_school_mno4
         '
@@ -6003,6 +6151,7 @@ Partial Class Form1
         Me.subeme_chi_edu_mid_school_mno4.Name = "subeme_chi_edu_mid_school_mno4"
         Me.subeme_chi_edu_mid_school_mno4.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_mid_school_mno4.TabIndex = 6
+        Me.subeme_chi_edu_mid_school_mno4.ValueMember = "school_name"
         '
         'subeme_chi_edu_ele_school_mno4
         '
@@ -6014,6 +6163,7 @@ Partial Class Form1
         Me.subeme_chi_edu_ele_school_mno4.Name = "subeme_chi_edu_ele_school_mno4"
         Me.subeme_chi_edu_ele_school_mno4.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_ele_school_mno4.TabIndex = 7
+        Me.subeme_chi_edu_ele_school_mno4.ValueMember = "school_name"
         '
         'subeme_chi_edu_kind_school_mno4
         '
@@ -6025,6 +6175,7 @@ Partial Class Form1
         Me.subeme_chi_edu_kind_school_mno4.Name = "subeme_chi_edu_kind_school_mno4"
         Me.subeme_chi_edu_kind_school_mno4.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_kind_school_mno4.TabIndex = 8
+        Me.subeme_chi_edu_kind_school_mno4.ValueMember = "school_name"
         '
         'subeme_chi_edu_school_type_label4
         '
@@ -6425,6 +6576,7 @@ Partial Class Form1
         Me.subeme_chi_edu_area_mno3.Name = "subeme_chi_edu_area_mno3"
         Me.subeme_chi_edu_area_mno3.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_area_mno3.TabIndex = 0
+        Me.subeme_chi_edu_area_mno3.ValueMember = "area_name"
         '
         'subeme_chi_edu_area_label3
         '
@@ -6445,6 +6597,7 @@ Partial Class Form1
         Me.subeme_chi_edu_study_mno3.Name = "subeme_chi_edu_study_mno3"
         Me.subeme_chi_edu_study_mno3.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_study_mno3.TabIndex = 2
+        Me.subeme_chi_edu_study_mno3.ValueMember = "study_name"
         '
         'subeme_chi_edu_colleges_label3
         '
@@ -6465,6 +6618,7 @@ Partial Class Form1
         Me.subeme_chi_edu_college_mno3.Name = "subeme_chi_edu_college_mno3"
         Me.subeme_chi_edu_college_mno3.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_college_mno3.TabIndex = 4
+        Me.subeme_chi_edu_college_mno3.ValueMember = "collenge_name"
         '
         'subeme_chi_edu_high_school_mno3
         '
@@ -6476,6 +6630,7 @@ Partial Class Form1
         Me.subeme_chi_edu_high_school_mno3.Name = "subeme_chi_edu_high_school_mno3"
         Me.subeme_chi_edu_high_school_mno3.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_high_school_mno3.TabIndex = 5
+        Me.subeme_chi_edu_high_school_mno3.ValueMember = "school_name"
         '
         'subeme_chi_edu_mid_school_mno3
         '
@@ -6487,6 +6642,7 @@ Partial Class Form1
         Me.subeme_chi_edu_mid_school_mno3.Name = "subeme_chi_edu_mid_school_mno3"
         Me.subeme_chi_edu_mid_school_mno3.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_mid_school_mno3.TabIndex = 6
+        Me.subeme_chi_edu_mid_school_mno3.ValueMember = "school_name"
         '
         'subeme_chi_edu_ele_school_mno3
         '
@@ -6498,6 +6654,7 @@ Partial Class Form1
         Me.subeme_chi_edu_ele_school_mno3.Name = "subeme_chi_edu_ele_school_mno3"
         Me.subeme_chi_edu_ele_school_mno3.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_ele_school_mno3.TabIndex = 7
+        Me.subeme_chi_edu_ele_school_mno3.ValueMember = "school_name"
         '
         'subeme_chi_edu_kind_school_mno3
         '
@@ -6509,6 +6666,7 @@ Partial Class Form1
         Me.subeme_chi_edu_kind_school_mno3.Name = "subeme_chi_edu_kind_school_mno3"
         Me.subeme_chi_edu_kind_school_mno3.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_kind_school_mno3.TabIndex = 8
+        Me.subeme_chi_edu_kind_school_mno3.ValueMember = "school_name"
         '
         'subeme_chi_edu_school_type_label3
         '
@@ -6909,6 +7067,7 @@ Partial Class Form1
         Me.subeme_chi_edu_area_mno2.Name = "subeme_chi_edu_area_mno2"
         Me.subeme_chi_edu_area_mno2.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_area_mno2.TabIndex = 0
+        Me.subeme_chi_edu_area_mno2.ValueMember = "area_name"
         '
         'subeme_chi_edu_area_label2
         '
@@ -6929,6 +7088,7 @@ Partial Class Form1
         Me.subeme_chi_edu_study_mno2.Name = "subeme_chi_edu_study_mno2"
         Me.subeme_chi_edu_study_mno2.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_study_mno2.TabIndex = 2
+        Me.subeme_chi_edu_study_mno2.ValueMember = "study_name"
         '
         'subeme_chi_edu_colleges_label2
         '
@@ -6949,6 +7109,7 @@ Partial Class Form1
         Me.subeme_chi_edu_college_mno2.Name = "subeme_chi_edu_college_mno2"
         Me.subeme_chi_edu_college_mno2.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_college_mno2.TabIndex = 4
+        Me.subeme_chi_edu_college_mno2.ValueMember = "collenge_name"
         '
         'subeme_chi_edu_high_school_mno2
         '
@@ -6960,6 +7121,7 @@ Partial Class Form1
         Me.subeme_chi_edu_high_school_mno2.Name = "subeme_chi_edu_high_school_mno2"
         Me.subeme_chi_edu_high_school_mno2.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_high_school_mno2.TabIndex = 5
+        Me.subeme_chi_edu_high_school_mno2.ValueMember = "school_name"
         '
         'subeme_chi_edu_mid_school_mno2
         '
@@ -6971,6 +7133,7 @@ Partial Class Form1
         Me.subeme_chi_edu_mid_school_mno2.Name = "subeme_chi_edu_mid_school_mno2"
         Me.subeme_chi_edu_mid_school_mno2.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_mid_school_mno2.TabIndex = 6
+        Me.subeme_chi_edu_mid_school_mno2.ValueMember = "school_name"
         '
         'subeme_chi_edu_ele_school_mno2
         '
@@ -6982,6 +7145,7 @@ Partial Class Form1
         Me.subeme_chi_edu_ele_school_mno2.Name = "subeme_chi_edu_ele_school_mno2"
         Me.subeme_chi_edu_ele_school_mno2.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_ele_school_mno2.TabIndex = 7
+        Me.subeme_chi_edu_ele_school_mno2.ValueMember = "school_name"
         '
         'subeme_chi_edu_kind_school_mno2
         '
@@ -6993,6 +7157,7 @@ Partial Class Form1
         Me.subeme_chi_edu_kind_school_mno2.Name = "subeme_chi_edu_kind_school_mno2"
         Me.subeme_chi_edu_kind_school_mno2.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_kind_school_mno2.TabIndex = 8
+        Me.subeme_chi_edu_kind_school_mno2.ValueMember = "school_name"
         '
         'subeme_chi_edu_school_type_label2
         '
@@ -7383,6 +7548,7 @@ Partial Class Form1
         Me.subeme_chi_edu_area_mno1.Name = "subeme_chi_edu_area_mno1"
         Me.subeme_chi_edu_area_mno1.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_area_mno1.TabIndex = 0
+        Me.subeme_chi_edu_area_mno1.ValueMember = "area_name"
         '
         'subeme_chi_edu_area_label1
         '
@@ -7403,6 +7569,7 @@ Partial Class Form1
         Me.subeme_chi_edu_study_mno1.Name = "subeme_chi_edu_study_mno1"
         Me.subeme_chi_edu_study_mno1.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_study_mno1.TabIndex = 2
+        Me.subeme_chi_edu_study_mno1.ValueMember = "study_name"
         '
         'subeme_chi_edu_colleges_label1
         '
@@ -7423,6 +7590,7 @@ Partial Class Form1
         Me.subeme_chi_edu_college_mno1.Name = "subeme_chi_edu_college_mno1"
         Me.subeme_chi_edu_college_mno1.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_college_mno1.TabIndex = 4
+        Me.subeme_chi_edu_college_mno1.ValueMember = "collenge_name"
         '
         'subeme_chi_edu_high_school_mno1
         '
@@ -7434,6 +7602,7 @@ Partial Class Form1
         Me.subeme_chi_edu_high_school_mno1.Name = "subeme_chi_edu_high_school_mno1"
         Me.subeme_chi_edu_high_school_mno1.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_high_school_mno1.TabIndex = 5
+        Me.subeme_chi_edu_high_school_mno1.ValueMember = "school_name"
         '
         'subeme_chi_edu_mid_school_mno1
         '
@@ -7445,6 +7614,7 @@ Partial Class Form1
         Me.subeme_chi_edu_mid_school_mno1.Name = "subeme_chi_edu_mid_school_mno1"
         Me.subeme_chi_edu_mid_school_mno1.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_mid_school_mno1.TabIndex = 6
+        Me.subeme_chi_edu_mid_school_mno1.ValueMember = "school_name"
         '
         'subeme_chi_edu_ele_school_mno1
         '
@@ -7456,6 +7626,7 @@ Partial Class Form1
         Me.subeme_chi_edu_ele_school_mno1.Name = "subeme_chi_edu_ele_school_mno1"
         Me.subeme_chi_edu_ele_school_mno1.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_ele_school_mno1.TabIndex = 7
+        Me.subeme_chi_edu_ele_school_mno1.ValueMember = "school_name"
         '
         'subeme_chi_edu_kind_school_mno1
         '
@@ -7467,6 +7638,7 @@ Partial Class Form1
         Me.subeme_chi_edu_kind_school_mno1.Name = "subeme_chi_edu_kind_school_mno1"
         Me.subeme_chi_edu_kind_school_mno1.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_kind_school_mno1.TabIndex = 8
+        Me.subeme_chi_edu_kind_school_mno1.ValueMember = "school_name"
         '
         'subeme_chi_edu_school_type_label1
         '
@@ -8104,6 +8276,7 @@ Partial Class Form1
         Me.maininc_durable_goods_chg_combo.Name = "maininc_durable_goods_chg_combo"
         Me.maininc_durable_goods_chg_combo.Size = New System.Drawing.Size(100, 20)
         Me.maininc_durable_goods_chg_combo.TabIndex = 2
+        Me.maininc_durable_goods_chg_combo.ValueMember = "change_name"
         '
         'maininc_durable_goods_datalist
         '
@@ -8279,6 +8452,7 @@ Partial Class Form1
         Me.maininc_leisure_chg_combo.Name = "maininc_leisure_chg_combo"
         Me.maininc_leisure_chg_combo.Size = New System.Drawing.Size(100, 20)
         Me.maininc_leisure_chg_combo.TabIndex = 2
+        Me.maininc_leisure_chg_combo.ValueMember = "change_name"
         '
         'maininc_leisure_datalist
         '
@@ -8454,6 +8628,7 @@ Partial Class Form1
         Me.maininc_second_life_chg_combo.Name = "maininc_second_life_chg_combo"
         Me.maininc_second_life_chg_combo.Size = New System.Drawing.Size(100, 20)
         Me.maininc_second_life_chg_combo.TabIndex = 2
+        Me.maininc_second_life_chg_combo.ValueMember = "change_name"
         '
         'maininc_second_life_datalist
         '
@@ -8590,6 +8765,7 @@ Partial Class Form1
         Me.maininc_arrd_found_combo.Name = "maininc_arrd_found_combo"
         Me.maininc_arrd_found_combo.Size = New System.Drawing.Size(100, 20)
         Me.maininc_arrd_found_combo.TabIndex = 1
+        Me.maininc_arrd_found_combo.ValueMember = "prepara_name"
         '
         'maininc_arrd_found
         '
@@ -8651,6 +8827,7 @@ Partial Class Form1
         Me.maininc_arrd_found_c1_combo.Name = "maininc_arrd_found_c1_combo"
         Me.maininc_arrd_found_c1_combo.Size = New System.Drawing.Size(100, 20)
         Me.maininc_arrd_found_c1_combo.TabIndex = 1
+        Me.maininc_arrd_found_c1_combo.ValueMember = "prepara_name"
         '
         'maininc_arrd_found_c1_bef_label
         '
@@ -8754,6 +8931,7 @@ Partial Class Form1
         Me.maininc_arrd_found_c2_combo.Name = "maininc_arrd_found_c2_combo"
         Me.maininc_arrd_found_c2_combo.Size = New System.Drawing.Size(100, 20)
         Me.maininc_arrd_found_c2_combo.TabIndex = 1
+        Me.maininc_arrd_found_c2_combo.ValueMember = "prepara_name"
         '
         'maininc_arrd_found_c2
         '
@@ -9116,195 +9294,6 @@ Partial Class Form1
         Me.maininc_chi_edu_school_test_val_btn7.TabIndex = 18
         Me.maininc_chi_edu_school_test_val_btn7.Text = "教育費参考資料"
         Me.maininc_chi_edu_school_test_val_btn7.UseVisualStyleBackColor = True
-        '
-        'maininc_chi_edu_school_type_panel7
-        '
-        Me.maininc_chi_edu_school_type_panel7.Controls.Add(Me.maininc_chi_edu_area_mno7)
-        Me.maininc_chi_edu_school_type_panel7.Controls.Add(Me.maininc_chi_edu_area_label7)
-        Me.maininc_chi_edu_school_type_panel7.Controls.Add(Me.maininc_chi_edu_study_mno7)
-        Me.maininc_chi_edu_school_type_panel7.Controls.Add(Me.maininc_chi_edu_colleges_label7)
-        Me.maininc_chi_edu_school_type_panel7.Controls.Add(Me.maininc_chi_edu_college_mno7)
-        Me.maininc_chi_edu_school_type_panel7.Controls.Add(Me.maininc_chi_edu_high_school_mno7)
-        Me.maininc_chi_edu_school_type_panel7.Controls.Add(Me.maininc_chi_edu_mid_school_mno7)
-        Me.maininc_chi_edu_school_type_panel7.Controls.Add(Me.maininc_chi_edu_ele_school_mno7)
-        Me.maininc_chi_edu_school_type_panel7.Controls.Add(Me.maininc_chi_edu_kind_school_mno7)
-        Me.maininc_chi_edu_school_type_panel7.Controls.Add(Me.maininc_chi_edu_school_type_label7)
-        Me.maininc_chi_edu_school_type_panel7.Controls.Add(Me.maininc_chi_edu_college_label7)
-        Me.maininc_chi_edu_school_type_panel7.Controls.Add(Me.maininc_chi_edu_high_school_label7)
-        Me.maininc_chi_edu_school_type_panel7.Controls.Add(Me.maininc_chi_edu_mid_school_label7)
-        Me.maininc_chi_edu_school_type_panel7.Controls.Add(Me.maininc_chi_edu_ele_school_label7)
-        Me.maininc_chi_edu_school_type_panel7.Controls.Add(Me.maininc_chi_edu_kind_school_label7)
-        Me.maininc_chi_edu_school_type_panel7.Location = New System.Drawing.Point(3, 26)
-        Me.maininc_chi_edu_school_type_panel7.Name = "maininc_chi_edu_school_type_panel7"
-        Me.maininc_chi_edu_school_type_panel7.Size = New System.Drawing.Size(941, 46)
-        Me.maininc_chi_edu_school_type_panel7.TabIndex = 10
-        '
-        'maininc_chi_edu_area_mno7
-        '
-        Me.maininc_chi_edu_area_mno7.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_7BindingSource, "area_mno", True))
-        Me.maininc_chi_edu_area_mno7.DataSource = Me.Areamst63BindingSource
-        Me.maininc_chi_edu_area_mno7.DisplayMember = "area_name"
-        Me.maininc_chi_edu_area_mno7.FormattingEnabled = True
-        Me.maininc_chi_edu_area_mno7.Location = New System.Drawing.Point(730, 19)
-        Me.maininc_chi_edu_area_mno7.Name = "maininc_chi_edu_area_mno7"
-        Me.maininc_chi_edu_area_mno7.Size = New System.Drawing.Size(100, 20)
-        Me.maininc_chi_edu_area_mno7.TabIndex = 0
-        '
-        'maininc_chi_edu_area_label7
-        '
-        Me.maininc_chi_edu_area_label7.AutoSize = True
-        Me.maininc_chi_edu_area_label7.Location = New System.Drawing.Point(730, 3)
-        Me.maininc_chi_edu_area_label7.Name = "maininc_chi_edu_area_label7"
-        Me.maininc_chi_edu_area_label7.Size = New System.Drawing.Size(100, 12)
-        Me.maininc_chi_edu_area_label7.TabIndex = 1
-        Me.maininc_chi_edu_area_label7.Text = "住まい"
-        '
-        'maininc_chi_edu_study_mno7
-        '
-        Me.maininc_chi_edu_study_mno7.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_7BindingSource, "study_mno", True))
-        Me.maininc_chi_edu_study_mno7.DataSource = Me.Studymst63BindingSource
-        Me.maininc_chi_edu_study_mno7.DisplayMember = "study_name"
-        Me.maininc_chi_edu_study_mno7.FormattingEnabled = True
-        Me.maininc_chi_edu_study_mno7.Location = New System.Drawing.Point(620, 19)
-        Me.maininc_chi_edu_study_mno7.Name = "maininc_chi_edu_study_mno7"
-        Me.maininc_chi_edu_study_mno7.Size = New System.Drawing.Size(100, 20)
-        Me.maininc_chi_edu_study_mno7.TabIndex = 2
-        '
-        'maininc_chi_edu_colleges_label7
-        '
-        Me.maininc_chi_edu_colleges_label7.AutoSize = True
-        Me.maininc_chi_edu_colleges_label7.Location = New System.Drawing.Point(620, 3)
-        Me.maininc_chi_edu_colleges_label7.Name = "maininc_chi_edu_colleges_label7"
-        Me.maininc_chi_edu_colleges_label7.Size = New System.Drawing.Size(100, 12)
-        Me.maininc_chi_edu_colleges_label7.TabIndex = 3
-        Me.maininc_chi_edu_colleges_label7.Text = "学部"
-        '
-        'maininc_chi_edu_college_mno7
-        '
-        Me.maininc_chi_edu_college_mno7.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_7BindingSource, "collenge_mno", True))
-        Me.maininc_chi_edu_college_mno7.DataSource = Me.Collengemst63BindingSource
-        Me.maininc_chi_edu_college_mno7.DisplayMember = "collenge_name"
-        Me.maininc_chi_edu_college_mno7.FormattingEnabled = True
-        Me.maininc_chi_edu_college_mno7.Location = New System.Drawing.Point(510, 19)
-        Me.maininc_chi_edu_college_mno7.Name = "maininc_chi_edu_college_mno7"
-        Me.maininc_chi_edu_college_mno7.Size = New System.Drawing.Size(100, 20)
-        Me.maininc_chi_edu_college_mno7.TabIndex = 4
-        '
-        'maininc_chi_edu_high_school_mno7
-        '
-        Me.maininc_chi_edu_high_school_mno7.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_7BindingSource, "high_school_mno", True))
-        Me.maininc_chi_edu_high_school_mno7.DataSource = Me.Schoolmstmi6BindingSource
-        Me.maininc_chi_edu_high_school_mno7.DisplayMember = "school_name"
-        Me.maininc_chi_edu_high_school_mno7.FormattingEnabled = True
-        Me.maininc_chi_edu_high_school_mno7.Location = New System.Drawing.Point(400, 19)
-        Me.maininc_chi_edu_high_school_mno7.Name = "maininc_chi_edu_high_school_mno7"
-        Me.maininc_chi_edu_high_school_mno7.Size = New System.Drawing.Size(100, 20)
-        Me.maininc_chi_edu_high_school_mno7.TabIndex = 5
-        '
-        'maininc_chi_edu_mid_school_mno7
-        '
-        Me.maininc_chi_edu_mid_school_mno7.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_7BindingSource, "mid_school_mno", True))
-        Me.maininc_chi_edu_mid_school_mno7.DataSource = Me.Schoolmstmi61BindingSource
-        Me.maininc_chi_edu_mid_school_mno7.DisplayMember = "school_name"
-        Me.maininc_chi_edu_mid_school_mno7.FormattingEnabled = True
-        Me.maininc_chi_edu_mid_school_mno7.Location = New System.Drawing.Point(290, 19)
-        Me.maininc_chi_edu_mid_school_mno7.Name = "maininc_chi_edu_mid_school_mno7"
-        Me.maininc_chi_edu_mid_school_mno7.Size = New System.Drawing.Size(100, 20)
-        Me.maininc_chi_edu_mid_school_mno7.TabIndex = 6
-        '
-        'maininc_chi_edu_ele_school_mno7
-        '
-        Me.maininc_chi_edu_ele_school_mno7.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_7BindingSource, "ele_school_mno", True))
-        Me.maininc_chi_edu_ele_school_mno7.DataSource = Me.Schoolmstmi62BindingSource
-        Me.maininc_chi_edu_ele_school_mno7.DisplayMember = "school_name"
-        Me.maininc_chi_edu_ele_school_mno7.FormattingEnabled = True
-        Me.maininc_chi_edu_ele_school_mno7.Location = New System.Drawing.Point(180, 19)
-        Me.maininc_chi_edu_ele_school_mno7.Name = "maininc_chi_edu_ele_school_mno7"
-        Me.maininc_chi_edu_ele_school_mno7.Size = New System.Drawing.Size(100, 20)
-        Me.maininc_chi_edu_ele_school_mno7.TabIndex = 7
-        '
-        'maininc_chi_edu_kind_school_mno7
-        '
-        Me.maininc_chi_edu_kind_school_mno7.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_7BindingSource, "kind_school_mno", True))
-        Me.maininc_chi_edu_kind_school_mno7.DataSource = Me.Schoolmstmi63BindingSource
-        Me.maininc_chi_edu_kind_school_mno7.DisplayMember = "school_name"
-        Me.maininc_chi_edu_kind_school_mno7.FormattingEnabled = True
-        Me.maininc_chi_edu_kind_school_mno7.Location = New System.Drawing.Point(70, 19)
-        Me.maininc_chi_edu_kind_school_mno7.Name = "maininc_chi_edu_kind_school_mno7"
-        Me.maininc_chi_edu_kind_school_mno7.Size = New System.Drawing.Size(100, 20)
-        Me.maininc_chi_edu_kind_school_mno7.TabIndex = 8
-        '
-        'maininc_chi_edu_school_type_label7
-        '
-        Me.maininc_chi_edu_school_type_label7.AutoSize = True
-        Me.maininc_chi_edu_school_type_label7.Location = New System.Drawing.Point(5, 24)
-        Me.maininc_chi_edu_school_type_label7.Name = "maininc_chi_edu_school_type_label7"
-        Me.maininc_chi_edu_school_type_label7.Size = New System.Drawing.Size(60, 12)
-        Me.maininc_chi_edu_school_type_label7.TabIndex = 9
-        Me.maininc_chi_edu_school_type_label7.Text = "学校種別"
-        '
-        'maininc_chi_edu_college_label7
-        '
-        Me.maininc_chi_edu_college_label7.AutoSize = True
-        Me.maininc_chi_edu_college_label7.Location = New System.Drawing.Point(510, 3)
-        Me.maininc_chi_edu_college_label7.Name = "maininc_chi_edu_college_label7"
-        Me.maininc_chi_edu_college_label7.Size = New System.Drawing.Size(100, 12)
-        Me.maininc_chi_edu_college_label7.TabIndex = 10
-        Me.maininc_chi_edu_college_label7.Text = "大学"
-        '
-        'maininc_chi_edu_high_school_label7
-        '
-        Me.maininc_chi_edu_high_school_label7.AutoSize = True
-        Me.maininc_chi_edu_high_school_label7.Location = New System.Drawing.Point(400, 3)
-        Me.maininc_chi_edu_high_school_label7.Name = "maininc_chi_edu_high_school_label7"
-        Me.maininc_chi_edu_high_school_label7.Size = New System.Drawing.Size(100, 12)
-        Me.maininc_chi_edu_high_school_label7.TabIndex = 11
-        Me.maininc_chi_edu_high_school_label7.Text = "高校"
-        '
-        'maininc_chi_edu_mid_school_label7
-        '
-        Me.maininc_chi_edu_mid_school_label7.AutoSize = True
-        Me.maininc_chi_edu_mid_school_label7.Location = New System.Drawing.Point(290, 3)
-        Me.maininc_chi_edu_mid_school_label7.Name = "maininc_chi_edu_mid_school_label7"
-        Me.maininc_chi_edu_mid_school_label7.Size = New System.Drawing.Size(100, 12)
-        Me.maininc_chi_edu_mid_school_label7.TabIndex = 12
-        Me.maininc_chi_edu_mid_school_label7.Text = "中学校"
-        '
-        'maininc_chi_edu_ele_school_label7
-        '
-        Me.maininc_chi_edu_ele_school_label7.AutoSize = True
-        Me.maininc_chi_edu_ele_school_label7.Location = New System.Drawing.Point(180, 3)
-        Me.maininc_chi_edu_ele_school_label7.Name = "maininc_chi_edu_ele_school_label7"
-        Me.maininc_chi_edu_ele_school_label7.Size = New System.Drawing.Size(100, 12)
-        Me.maininc_chi_edu_ele_school_label7.TabIndex = 13
-        Me.maininc_chi_edu_ele_school_label7.Text = "小学校"
-        '
-        'maininc_chi_edu_kind_school_label7
-        '
-        Me.maininc_chi_edu_kind_school_label7.AutoSize = True
-        Me.maininc_chi_edu_kind_school_label7.Location = New System.Drawing.Point(70, 3)
-        Me.maininc_chi_edu_kind_school_label7.Name = "maininc_chi_edu_kind_school_label7"
-        Me.maininc_chi_edu_kind_school_label7.Size = New System.Drawing.Size(100, 12)
-        Me.maininc_chi_edu_kind_school_label7.TabIndex = 14
-        Me.maininc_chi_edu_kind_school_label7.Text = "幼稚園"
-        '
-        'maininc_chi_edu_all_val_panel7
-        '
-        Me.maininc_chi_edu_all_val_panel7.Controls.Add(Me.maininc_chi_edu_all_vals_label7)
-        Me.maininc_chi_edu_all_val_panel7.Controls.Add(Me.maininc_chi_edu_all_upval_label7)
-        Me.maininc_chi_edu_all_val_panel7.Location = New System.Drawing.Point(851, 74)
-        Me.maininc_chi_edu_all_val_panel7.Name = "maininc_chi_edu_all_val_panel7"
-        Me.maininc_chi_edu_all_val_panel7.Size = New System.Drawing.Size(91, 46)
-        Me.maininc_chi_edu_all_val_panel7.TabIndex = 11
-        '
-        'maininc_chi_edu_all_vals_label7
-        '
-        Me.maininc_chi_edu_all_vals_label7.AutoSize = True
-        Me.maininc_chi_edu_all_vals_label7.Location = New System.Drawing.Point(3, 3)
-        Me.maininc_chi_edu_all_vals_label7.Name = "maininc_chi_edu_all_vals_label7"
-        Me.maininc_chi_edu_all_vals_label7.Size = New System.Drawing.Size(60, 12)
-        Me.maininc_chi_edu_all_vals_label7.TabIndex = 0
-        Me.maininc_chi_edu_all_vals_label7.Text = "合計金額"
     End Sub
 
 End Class

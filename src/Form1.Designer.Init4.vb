@@ -7,6 +7,202 @@ Partial Class Form1
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponentPart4()
         '
+        'maininc_chi_edu_school_type_panel7
+        '
+        Me.maininc_chi_edu_school_type_panel7.Controls.Add(Me.maininc_chi_edu_area_mno7)
+        Me.maininc_chi_edu_school_type_panel7.Controls.Add(Me.maininc_chi_edu_area_label7)
+        Me.maininc_chi_edu_school_type_panel7.Controls.Add(Me.maininc_chi_edu_study_mno7)
+        Me.maininc_chi_edu_school_type_panel7.Controls.Add(Me.maininc_chi_edu_colleges_label7)
+        Me.maininc_chi_edu_school_type_panel7.Controls.Add(Me.maininc_chi_edu_college_mno7)
+        Me.maininc_chi_edu_school_type_panel7.Controls.Add(Me.maininc_chi_edu_high_school_mno7)
+        Me.maininc_chi_edu_school_type_panel7.Controls.Add(Me.maininc_chi_edu_mid_school_mno7)
+        Me.maininc_chi_edu_school_type_panel7.Controls.Add(Me.maininc_chi_edu_ele_school_mno7)
+        Me.maininc_chi_edu_school_type_panel7.Controls.Add(Me.maininc_chi_edu_kind_school_mno7)
+        Me.maininc_chi_edu_school_type_panel7.Controls.Add(Me.maininc_chi_edu_school_type_label7)
+        Me.maininc_chi_edu_school_type_panel7.Controls.Add(Me.maininc_chi_edu_college_label7)
+        Me.maininc_chi_edu_school_type_panel7.Controls.Add(Me.maininc_chi_edu_high_school_label7)
+        Me.maininc_chi_edu_school_type_panel7.Controls.Add(Me.maininc_chi_edu_mid_school_label7)
+        Me.maininc_chi_edu_school_type_panel7.Controls.Add(Me.maininc_chi_edu_ele_school_label7)
+        Me.maininc_chi_edu_school_type_panel7.Controls.Add(Me.maininc_chi_edu_kind_school_label7)
+        Me.maininc_chi_edu_school_type_panel7.Location = New System.Drawing.Point(3, 26)
+        Me.maininc_chi_edu_school_type_panel7.Name = "maininc_chi_edu_school_type_panel7"
+        Me.maininc_chi_edu_school_type_panel7.Size = New System.Drawing.Size(941, 46)
+        Me.maininc_chi_edu_school_type_panel7.TabIndex = 10
+        '
+        'maininc_chi_edu_area_mno7
+        '
+        Me.maininc_chi_edu_area_mno7.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_7BindingSource, "area_mno", True))
+        Me.maininc_chi_edu_area_mno7.DataSource = Me.Areamst63BindingSource
+        Me.maininc_chi_edu_area_mno7.DisplayMember = "area_name"
+        Me.maininc_chi_edu_area_mno7.FormattingEnabled = True
+        Me.maininc_chi_edu_area_mno7.Location = New System.Drawing.Point(730, 19)
+        Me.maininc_chi_edu_area_mno7.Name = "maininc_chi_edu_area_mno7"
+        Me.maininc_chi_edu_area_mno7.Size = New System.Drawing.Size(100, 20)
+        Me.maininc_chi_edu_area_mno7.TabIndex = 0
+        Me.maininc_chi_edu_area_mno7.ValueMember = "area_name"
+        '
+        'maininc_chi_edu_area_label7
+        '
+        Me.maininc_chi_edu_area_label7.AutoSize = True
+        Me.maininc_chi_edu_area_label7.Location = New System.Drawing.Point(730, 3)
+        Me.maininc_chi_edu_area_label7.Name = "maininc_chi_edu_area_label7"
+        Me.maininc_chi_edu_area_label7.Size = New System.Drawing.Size(100, 12)
+        Me.maininc_chi_edu_area_label7.TabIndex = 1
+        Me.maininc_chi_edu_area_label7.Text = "住まい"
+        '
+        'maininc_chi_edu_study_mno7
+        '
+        Me.maininc_chi_edu_study_mno7.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_7BindingSource, "study_mno", True))
+        Me.maininc_chi_edu_study_mno7.DataSource = Me.Studymst63BindingSource
+        Me.maininc_chi_edu_study_mno7.DisplayMember = "study_name"
+        Me.maininc_chi_edu_study_mno7.FormattingEnabled = True
+        Me.maininc_chi_edu_study_mno7.Location = New System.Drawing.Point(620, 19)
+        Me.maininc_chi_edu_study_mno7.Name = "maininc_chi_edu_study_mno7"
+        Me.maininc_chi_edu_study_mno7.Size = New System.Drawing.Size(100, 20)
+        Me.maininc_chi_edu_study_mno7.TabIndex = 2
+        Me.maininc_chi_edu_study_mno7.ValueMember = "study_name"
+        '
+        'maininc_chi_edu_colleges_label7
+        '
+        Me.maininc_chi_edu_colleges_label7.AutoSize = True
+        Me.maininc_chi_edu_colleges_label7.Location = New System.Drawing.Point(620, 3)
+        Me.maininc_chi_edu_colleges_label7.Name = "maininc_chi_edu_colleges_label7"
+        Me.maininc_chi_edu_colleges_label7.Size = New System.Drawing.Size(100, 12)
+        Me.maininc_chi_edu_colleges_label7.TabIndex = 3
+        Me.maininc_chi_edu_colleges_label7.Text = "学部"
+        '
+        'maininc_chi_edu_college_mno7
+        '
+        Me.maininc_chi_edu_college_mno7.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_7BindingSource, "collenge_mno", True))
+        Me.maininc_chi_edu_college_mno7.DataSource = Me.Collengemst63BindingSource
+        Me.maininc_chi_edu_college_mno7.DisplayMember = "collenge_name"
+        Me.maininc_chi_edu_college_mno7.FormattingEnabled = True
+        Me.maininc_chi_edu_college_mno7.Location = New System.Drawing.Point(510, 19)
+        Me.maininc_chi_edu_college_mno7.Name = "maininc_chi_edu_college_mno7"
+        Me.maininc_chi_edu_college_mno7.Size = New System.Drawing.Size(100, 20)
+        Me.maininc_chi_edu_college_mno7.TabIndex = 4
+        Me.maininc_chi_edu_college_mno7.ValueMember = "collenge_name"
+        '
+        'maininc_chi_edu_high_school_mno7
+        '
+        Me.maininc_chi_edu_high_school_mno7.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_7BindingSource, "high_school_mno", True))
+        Me.maininc_chi_edu_high_school_mno7.DataSource = Me.Schoolmstmi6BindingSource
+        Me.maininc_chi_edu_high_school_mno7.DisplayMember = "school_name"
+        Me.maininc_chi_edu_high_school_mno7.FormattingEnabled = True
+        Me.maininc_chi_edu_high_school_mno7.Location = New System.Drawing.Point(400, 19)
+        Me.maininc_chi_edu_high_school_mno7.Name = "maininc_chi_edu_high_school_mno7"
+        Me.maininc_chi_edu_high_school_mno7.Size = New System.Drawing.Size(100, 20)
+        Me.maininc_chi_edu_high_school_mno7.TabIndex = 5
+        Me.maininc_chi_edu_high_school_mno7.ValueMember = "school_name"
+        '
+        'maininc_chi_edu_mid_school_mno7
+        '
+        Me.maininc_chi_edu_mid_school_mno7.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_7BindingSource, "mid_school_mno", True))
+        Me.maininc_chi_edu_mid_school_mno7.DataSource = Me.Schoolmstmi61BindingSource
+        Me.maininc_chi_edu_mid_school_mno7.DisplayMember = "school_name"
+        Me.maininc_chi_edu_mid_school_mno7.FormattingEnabled = True
+        Me.maininc_chi_edu_mid_school_mno7.Location = New System.Drawing.Point(290, 19)
+        Me.maininc_chi_edu_mid_school_mno7.Name = "maininc_chi_edu_mid_school_mno7"
+        Me.maininc_chi_edu_mid_school_mno7.Size = New System.Drawing.Size(100, 20)
+        Me.maininc_chi_edu_mid_school_mno7.TabIndex = 6
+        Me.maininc_chi_edu_mid_school_mno7.ValueMember = "school_name"
+        '
+        'maininc_chi_edu_ele_school_mno7
+        '
+        Me.maininc_chi_edu_ele_school_mno7.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_7BindingSource, "ele_school_mno", True))
+        Me.maininc_chi_edu_ele_school_mno7.DataSource = Me.Schoolmstmi62BindingSource
+        Me.maininc_chi_edu_ele_school_mno7.DisplayMember = "school_name"
+        Me.maininc_chi_edu_ele_school_mno7.FormattingEnabled = True
+        Me.maininc_chi_edu_ele_school_mno7.Location = New System.Drawing.Point(180, 19)
+        Me.maininc_chi_edu_ele_school_mno7.Name = "maininc_chi_edu_ele_school_mno7"
+        Me.maininc_chi_edu_ele_school_mno7.Size = New System.Drawing.Size(100, 20)
+        Me.maininc_chi_edu_ele_school_mno7.TabIndex = 7
+        Me.maininc_chi_edu_ele_school_mno7.ValueMember = "school_name"
+        '
+        'maininc_chi_edu_kind_school_mno7
+        '
+        Me.maininc_chi_edu_kind_school_mno7.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_7BindingSource, "kind_school_mno", True))
+        Me.maininc_chi_edu_kind_school_mno7.DataSource = Me.Schoolmstmi63BindingSource
+        Me.maininc_chi_edu_kind_school_mno7.DisplayMember = "school_name"
+        Me.maininc_chi_edu_kind_school_mno7.FormattingEnabled = True
+        Me.maininc_chi_edu_kind_school_mno7.Location = New System.Drawing.Point(70, 19)
+        Me.maininc_chi_edu_kind_school_mno7.Name = "maininc_chi_edu_kind_school_mno7"
+        Me.maininc_chi_edu_kind_school_mno7.Size = New System.Drawing.Size(100, 20)
+        Me.maininc_chi_edu_kind_school_mno7.TabIndex = 8
+        Me.maininc_chi_edu_kind_school_mno7.ValueMember = "school_name"
+        '
+        'maininc_chi_edu_school_type_label7
+        '
+        Me.maininc_chi_edu_school_type_label7.AutoSize = True
+        Me.maininc_chi_edu_school_type_label7.Location = New System.Drawing.Point(5, 24)
+        Me.maininc_chi_edu_school_type_label7.Name = "maininc_chi_edu_school_type_label7"
+        Me.maininc_chi_edu_school_type_label7.Size = New System.Drawing.Size(60, 12)
+        Me.maininc_chi_edu_school_type_label7.TabIndex = 9
+        Me.maininc_chi_edu_school_type_label7.Text = "学校種別"
+        '
+        'maininc_chi_edu_college_label7
+        '
+        Me.maininc_chi_edu_college_label7.AutoSize = True
+        Me.maininc_chi_edu_college_label7.Location = New System.Drawing.Point(510, 3)
+        Me.maininc_chi_edu_college_label7.Name = "maininc_chi_edu_college_label7"
+        Me.maininc_chi_edu_college_label7.Size = New System.Drawing.Size(100, 12)
+        Me.maininc_chi_edu_college_label7.TabIndex = 10
+        Me.maininc_chi_edu_college_label7.Text = "大学"
+        '
+        'maininc_chi_edu_high_school_label7
+        '
+        Me.maininc_chi_edu_high_school_label7.AutoSize = True
+        Me.maininc_chi_edu_high_school_label7.Location = New System.Drawing.Point(400, 3)
+        Me.maininc_chi_edu_high_school_label7.Name = "maininc_chi_edu_high_school_label7"
+        Me.maininc_chi_edu_high_school_label7.Size = New System.Drawing.Size(100, 12)
+        Me.maininc_chi_edu_high_school_label7.TabIndex = 11
+        Me.maininc_chi_edu_high_school_label7.Text = "高校"
+        '
+        'maininc_chi_edu_mid_school_label7
+        '
+        Me.maininc_chi_edu_mid_school_label7.AutoSize = True
+        Me.maininc_chi_edu_mid_school_label7.Location = New System.Drawing.Point(290, 3)
+        Me.maininc_chi_edu_mid_school_label7.Name = "maininc_chi_edu_mid_school_label7"
+        Me.maininc_chi_edu_mid_school_label7.Size = New System.Drawing.Size(100, 12)
+        Me.maininc_chi_edu_mid_school_label7.TabIndex = 12
+        Me.maininc_chi_edu_mid_school_label7.Text = "中学校"
+        '
+        'maininc_chi_edu_ele_school_label7
+        '
+        Me.maininc_chi_edu_ele_school_label7.AutoSize = True
+        Me.maininc_chi_edu_ele_school_label7.Location = New System.Drawing.Point(180, 3)
+        Me.maininc_chi_edu_ele_school_label7.Name = "maininc_chi_edu_ele_school_label7"
+        Me.maininc_chi_edu_ele_school_label7.Size = New System.Drawing.Size(100, 12)
+        Me.maininc_chi_edu_ele_school_label7.TabIndex = 13
+        Me.maininc_chi_edu_ele_school_label7.Text = "小学校"
+        '
+        'maininc_chi_edu_kind_school_label7
+        '
+        Me.maininc_chi_edu_kind_school_label7.AutoSize = True
+        Me.maininc_chi_edu_kind_school_label7.Location = New System.Drawing.Point(70, 3)
+        Me.maininc_chi_edu_kind_school_label7.Name = "maininc_chi_edu_kind_school_label7"
+        Me.maininc_chi_edu_kind_school_label7.Size = New System.Drawing.Size(100, 12)
+        Me.maininc_chi_edu_kind_school_label7.TabIndex = 14
+        Me.maininc_chi_edu_kind_school_label7.Text = "幼稚園"
+        '
+        'maininc_chi_edu_all_val_panel7
+        '
+        Me.maininc_chi_edu_all_val_panel7.Controls.Add(Me.maininc_chi_edu_all_vals_label7)
+        Me.maininc_chi_edu_all_val_panel7.Controls.Add(Me.maininc_chi_edu_all_upval_label7)
+        Me.maininc_chi_edu_all_val_panel7.Location = New System.Drawing.Point(851, 74)
+        Me.maininc_chi_edu_all_val_panel7.Name = "maininc_chi_edu_all_val_panel7"
+        Me.maininc_chi_edu_all_val_panel7.Size = New System.Drawing.Size(91, 46)
+        Me.maininc_chi_edu_all_val_panel7.TabIndex = 11
+        '
+        'maininc_chi_edu_all_vals_label7
+        '
+        Me.maininc_chi_edu_all_vals_label7.AutoSize = True
+        Me.maininc_chi_edu_all_vals_label7.Location = New System.Drawing.Point(3, 3)
+        Me.maininc_chi_edu_all_vals_label7.Name = "maininc_chi_edu_all_vals_label7"
+        Me.maininc_chi_edu_all_vals_label7.Size = New System.Drawing.Size(60, 12)
+        Me.maininc_chi_edu_all_vals_label7.TabIndex = 0
+        Me.maininc_chi_edu_all_vals_label7.Text = "合計金額"
+        '
         'maininc_chi_edu_all_upval_label7
         '
         Me.maininc_chi_edu_all_upval_label7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_7BindingSource, "upall_val", True))
@@ -143,6 +339,7 @@ Partial Class Form1
         Me.maininc_chi_edu_area_mno8.Name = "maininc_chi_edu_area_mno8"
         Me.maininc_chi_edu_area_mno8.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_area_mno8.TabIndex = 0
+        Me.maininc_chi_edu_area_mno8.ValueMember = "area_name"
         '
         'maininc_chi_edu_area_label8
         '
@@ -163,6 +360,7 @@ Partial Class Form1
         Me.maininc_chi_edu_study_mno8.Name = "maininc_chi_edu_study_mno8"
         Me.maininc_chi_edu_study_mno8.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_study_mno8.TabIndex = 2
+        Me.maininc_chi_edu_study_mno8.ValueMember = "study_name"
         '
         'maininc_chi_edu_colleges_label8
         '
@@ -183,6 +381,7 @@ Partial Class Form1
         Me.maininc_chi_edu_college_mno8.Name = "maininc_chi_edu_college_mno8"
         Me.maininc_chi_edu_college_mno8.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_college_mno8.TabIndex = 4
+        Me.maininc_chi_edu_college_mno8.ValueMember = "collenge_name"
         '
         'maininc_chi_edu_high_school_mno8
         '
@@ -194,6 +393,7 @@ Partial Class Form1
         Me.maininc_chi_edu_high_school_mno8.Name = "maininc_chi_edu_high_school_mno8"
         Me.maininc_chi_edu_high_school_mno8.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_high_school_mno8.TabIndex = 5
+        Me.maininc_chi_edu_high_school_mno8.ValueMember = "school_name"
         '
         'maininc_chi_edu_mid_school_mno8
         '
@@ -205,6 +405,7 @@ Partial Class Form1
         Me.maininc_chi_edu_mid_school_mno8.Name = "maininc_chi_edu_mid_school_mno8"
         Me.maininc_chi_edu_mid_school_mno8.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_mid_school_mno8.TabIndex = 6
+        Me.maininc_chi_edu_mid_school_mno8.ValueMember = "school_name"
         '
         'maininc_chi_edu_ele_school_mno8
         '
@@ -216,6 +417,7 @@ Partial Class Form1
         Me.maininc_chi_edu_ele_school_mno8.Name = "maininc_chi_edu_ele_school_mno8"
         Me.maininc_chi_edu_ele_school_mno8.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_ele_school_mno8.TabIndex = 7
+        Me.maininc_chi_edu_ele_school_mno8.ValueMember = "school_name"
         '
         'maininc_chi_edu_kind_school_mno8
         '
@@ -227,6 +429,7 @@ Partial Class Form1
         Me.maininc_chi_edu_kind_school_mno8.Name = "maininc_chi_edu_kind_school_mno8"
         Me.maininc_chi_edu_kind_school_mno8.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_kind_school_mno8.TabIndex = 8
+        Me.maininc_chi_edu_kind_school_mno8.ValueMember = "school_name"
         '
         'maininc_chi_edu_school_type_label8
         '
@@ -818,6 +1021,7 @@ Partial Class Form1
         Me.maininc_chi_edu_area_mno6.Name = "maininc_chi_edu_area_mno6"
         Me.maininc_chi_edu_area_mno6.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_area_mno6.TabIndex = 0
+        Me.maininc_chi_edu_area_mno6.ValueMember = "area_name"
         '
         'maininc_chi_edu_area_label6
         '
@@ -838,6 +1042,7 @@ Partial Class Form1
         Me.maininc_chi_edu_study_mno6.Name = "maininc_chi_edu_study_mno6"
         Me.maininc_chi_edu_study_mno6.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_study_mno6.TabIndex = 2
+        Me.maininc_chi_edu_study_mno6.ValueMember = "study_name"
         '
         'maininc_chi_edu_colleges_label6
         '
@@ -858,6 +1063,7 @@ Partial Class Form1
         Me.maininc_chi_edu_college_mno6.Name = "maininc_chi_edu_college_mno6"
         Me.maininc_chi_edu_college_mno6.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_college_mno6.TabIndex = 4
+        Me.maininc_chi_edu_college_mno6.ValueMember = "collenge_name"
         '
         'maininc_chi_edu_high_school_mno6
         '
@@ -869,6 +1075,7 @@ Partial Class Form1
         Me.maininc_chi_edu_high_school_mno6.Name = "maininc_chi_edu_high_school_mno6"
         Me.maininc_chi_edu_high_school_mno6.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_high_school_mno6.TabIndex = 5
+        Me.maininc_chi_edu_high_school_mno6.ValueMember = "school_name"
         '
         'maininc_chi_edu_mid_school_mno6
         '
@@ -880,6 +1087,7 @@ Partial Class Form1
         Me.maininc_chi_edu_mid_school_mno6.Name = "maininc_chi_edu_mid_school_mno6"
         Me.maininc_chi_edu_mid_school_mno6.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_mid_school_mno6.TabIndex = 6
+        Me.maininc_chi_edu_mid_school_mno6.ValueMember = "school_name"
         '
         'maininc_chi_edu_ele_school_mno6
         '
@@ -891,6 +1099,7 @@ Partial Class Form1
         Me.maininc_chi_edu_ele_school_mno6.Name = "maininc_chi_edu_ele_school_mno6"
         Me.maininc_chi_edu_ele_school_mno6.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_ele_school_mno6.TabIndex = 7
+        Me.maininc_chi_edu_ele_school_mno6.ValueMember = "school_name"
         '
         'maininc_chi_edu_kind_school_mno6
         '
@@ -902,6 +1111,7 @@ Partial Class Form1
         Me.maininc_chi_edu_kind_school_mno6.Name = "maininc_chi_edu_kind_school_mno6"
         Me.maininc_chi_edu_kind_school_mno6.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_kind_school_mno6.TabIndex = 8
+        Me.maininc_chi_edu_kind_school_mno6.ValueMember = "school_name"
         '
         'maininc_chi_edu_school_type_label6
         '
@@ -1302,6 +1512,7 @@ Partial Class Form1
         Me.maininc_chi_edu_area_mno5.Name = "maininc_chi_edu_area_mno5"
         Me.maininc_chi_edu_area_mno5.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_area_mno5.TabIndex = 0
+        Me.maininc_chi_edu_area_mno5.ValueMember = "area_name"
         '
         'maininc_chi_edu_area_label5
         '
@@ -1322,6 +1533,7 @@ Partial Class Form1
         Me.maininc_chi_edu_study_mno5.Name = "maininc_chi_edu_study_mno5"
         Me.maininc_chi_edu_study_mno5.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_study_mno5.TabIndex = 2
+        Me.maininc_chi_edu_study_mno5.ValueMember = "study_name"
         '
         'maininc_chi_edu_colleges_label5
         '
@@ -1342,6 +1554,7 @@ Partial Class Form1
         Me.maininc_chi_edu_college_mno5.Name = "maininc_chi_edu_college_mno5"
         Me.maininc_chi_edu_college_mno5.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_college_mno5.TabIndex = 4
+        Me.maininc_chi_edu_college_mno5.ValueMember = "collenge_name"
         '
         'maininc_chi_edu_high_school_mno5
         '
@@ -1353,6 +1566,7 @@ Partial Class Form1
         Me.maininc_chi_edu_high_school_mno5.Name = "maininc_chi_edu_high_school_mno5"
         Me.maininc_chi_edu_high_school_mno5.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_high_school_mno5.TabIndex = 5
+        Me.maininc_chi_edu_high_school_mno5.ValueMember = "school_name"
         '
         'maininc_chi_edu_mid_school_mno5
         '
@@ -1364,6 +1578,7 @@ Partial Class Form1
         Me.maininc_chi_edu_mid_school_mno5.Name = "maininc_chi_edu_mid_school_mno5"
         Me.maininc_chi_edu_mid_school_mno5.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_mid_school_mno5.TabIndex = 6
+        Me.maininc_chi_edu_mid_school_mno5.ValueMember = "school_name"
         '
         'maininc_chi_edu_ele_school_mno5
         '
@@ -1375,6 +1590,7 @@ Partial Class Form1
         Me.maininc_chi_edu_ele_school_mno5.Name = "maininc_chi_edu_ele_school_mno5"
         Me.maininc_chi_edu_ele_school_mno5.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_ele_school_mno5.TabIndex = 7
+        Me.maininc_chi_edu_ele_school_mno5.ValueMember = "school_name"
         '
         'maininc_chi_edu_kind_school_mno5
         '
@@ -1386,6 +1602,7 @@ Partial Class Form1
         Me.maininc_chi_edu_kind_school_mno5.Name = "maininc_chi_edu_kind_school_mno5"
         Me.maininc_chi_edu_kind_school_mno5.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_kind_school_mno5.TabIndex = 8
+        Me.maininc_chi_edu_kind_school_mno5.ValueMember = "school_name"
         '
         'maininc_chi_edu_school_type_label5
         '
@@ -1786,6 +2003,7 @@ Partial Class Form1
         Me.maininc_chi_edu_area_mno4.Name = "maininc_chi_edu_area_mno4"
         Me.maininc_chi_edu_area_mno4.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_area_mno4.TabIndex = 0
+        Me.maininc_chi_edu_area_mno4.ValueMember = "area_name"
         '
         'maininc_chi_edu_area_label4
         '
@@ -1806,6 +2024,7 @@ Partial Class Form1
         Me.maininc_chi_edu_study_mno4.Name = "maininc_chi_edu_study_mno4"
         Me.maininc_chi_edu_study_mno4.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_study_mno4.TabIndex = 2
+        Me.maininc_chi_edu_study_mno4.ValueMember = "study_name"
         '
         'maininc_chi_edu_colleges_label4
         '
@@ -1826,6 +2045,7 @@ Partial Class Form1
         Me.maininc_chi_edu_college_mno4.Name = "maininc_chi_edu_college_mno4"
         Me.maininc_chi_edu_college_mno4.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_college_mno4.TabIndex = 4
+        Me.maininc_chi_edu_college_mno4.ValueMember = "collenge_name"
         '
         'maininc_chi_edu_high_school_mno4
         '
@@ -1837,6 +2057,7 @@ Partial Class Form1
         Me.maininc_chi_edu_high_school_mno4.Name = "maininc_chi_edu_high_school_mno4"
         Me.maininc_chi_edu_high_school_mno4.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_high_school_mno4.TabIndex = 5
+        Me.maininc_chi_edu_high_school_mno4.ValueMember = "school_name"
         '
         'maininc_chi_edu_mid_school_mno4
         '
@@ -1848,6 +2069,7 @@ Partial Class Form1
         Me.maininc_chi_edu_mid_school_mno4.Name = "maininc_chi_edu_mid_school_mno4"
         Me.maininc_chi_edu_mid_school_mno4.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_mid_school_mno4.TabIndex = 6
+        Me.maininc_chi_edu_mid_school_mno4.ValueMember = "school_name"
         '
         'maininc_chi_edu_ele_school_mno4
         '
@@ -1859,6 +2081,7 @@ Partial Class Form1
         Me.maininc_chi_edu_ele_school_mno4.Name = "maininc_chi_edu_ele_school_mno4"
         Me.maininc_chi_edu_ele_school_mno4.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_ele_school_mno4.TabIndex = 7
+        Me.maininc_chi_edu_ele_school_mno4.ValueMember = "school_name"
         '
         'maininc_chi_edu_kind_school_mno4
         '
@@ -1870,6 +2093,7 @@ Partial Class Form1
         Me.maininc_chi_edu_kind_school_mno4.Name = "maininc_chi_edu_kind_school_mno4"
         Me.maininc_chi_edu_kind_school_mno4.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_kind_school_mno4.TabIndex = 8
+        Me.maininc_chi_edu_kind_school_mno4.ValueMember = "school_name"
         '
         'maininc_chi_edu_school_type_label4
         '
@@ -2270,6 +2494,7 @@ Partial Class Form1
         Me.maininc_chi_edu_area_mno3.Name = "maininc_chi_edu_area_mno3"
         Me.maininc_chi_edu_area_mno3.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_area_mno3.TabIndex = 0
+        Me.maininc_chi_edu_area_mno3.ValueMember = "area_name"
         '
         'maininc_chi_edu_area_label3
         '
@@ -2290,6 +2515,7 @@ Partial Class Form1
         Me.maininc_chi_edu_study_mno3.Name = "maininc_chi_edu_study_mno3"
         Me.maininc_chi_edu_study_mno3.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_study_mno3.TabIndex = 2
+        Me.maininc_chi_edu_study_mno3.ValueMember = "study_name"
         '
         'maininc_chi_edu_colleges_label3
         '
@@ -2310,6 +2536,7 @@ Partial Class Form1
         Me.maininc_chi_edu_college_mno3.Name = "maininc_chi_edu_college_mno3"
         Me.maininc_chi_edu_college_mno3.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_college_mno3.TabIndex = 4
+        Me.maininc_chi_edu_college_mno3.ValueMember = "collenge_name"
         '
         'maininc_chi_edu_high_school_mno3
         '
@@ -2321,6 +2548,7 @@ Partial Class Form1
         Me.maininc_chi_edu_high_school_mno3.Name = "maininc_chi_edu_high_school_mno3"
         Me.maininc_chi_edu_high_school_mno3.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_high_school_mno3.TabIndex = 5
+        Me.maininc_chi_edu_high_school_mno3.ValueMember = "school_name"
         '
         'maininc_chi_edu_mid_school_mno3
         '
@@ -2332,6 +2560,7 @@ Partial Class Form1
         Me.maininc_chi_edu_mid_school_mno3.Name = "maininc_chi_edu_mid_school_mno3"
         Me.maininc_chi_edu_mid_school_mno3.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_mid_school_mno3.TabIndex = 6
+        Me.maininc_chi_edu_mid_school_mno3.ValueMember = "school_name"
         '
         'maininc_chi_edu_ele_school_mno3
         '
@@ -2343,6 +2572,7 @@ Partial Class Form1
         Me.maininc_chi_edu_ele_school_mno3.Name = "maininc_chi_edu_ele_school_mno3"
         Me.maininc_chi_edu_ele_school_mno3.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_ele_school_mno3.TabIndex = 7
+        Me.maininc_chi_edu_ele_school_mno3.ValueMember = "school_name"
         '
         'maininc_chi_edu_kind_school_mno3
         '
@@ -2354,6 +2584,7 @@ Partial Class Form1
         Me.maininc_chi_edu_kind_school_mno3.Name = "maininc_chi_edu_kind_school_mno3"
         Me.maininc_chi_edu_kind_school_mno3.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_kind_school_mno3.TabIndex = 8
+        Me.maininc_chi_edu_kind_school_mno3.ValueMember = "school_name"
         '
         'maininc_chi_edu_school_type_label3
         '
@@ -2754,6 +2985,7 @@ Partial Class Form1
         Me.maininc_chi_edu_area_mno2.Name = "maininc_chi_edu_area_mno2"
         Me.maininc_chi_edu_area_mno2.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_area_mno2.TabIndex = 0
+        Me.maininc_chi_edu_area_mno2.ValueMember = "area_name"
         '
         'maininc_chi_edu_area_label2
         '
@@ -2774,6 +3006,7 @@ Partial Class Form1
         Me.maininc_chi_edu_study_mno2.Name = "maininc_chi_edu_study_mno2"
         Me.maininc_chi_edu_study_mno2.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_study_mno2.TabIndex = 2
+        Me.maininc_chi_edu_study_mno2.ValueMember = "study_name"
         '
         'maininc_chi_edu_colleges_label2
         '
@@ -2794,6 +3027,7 @@ Partial Class Form1
         Me.maininc_chi_edu_college_mno2.Name = "maininc_chi_edu_college_mno2"
         Me.maininc_chi_edu_college_mno2.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_college_mno2.TabIndex = 4
+        Me.maininc_chi_edu_college_mno2.ValueMember = "collenge_name"
         '
         'maininc_chi_edu_high_school_mno2
         '
@@ -2805,6 +3039,7 @@ Partial Class Form1
         Me.maininc_chi_edu_high_school_mno2.Name = "maininc_chi_edu_high_school_mno2"
         Me.maininc_chi_edu_high_school_mno2.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_high_school_mno2.TabIndex = 5
+        Me.maininc_chi_edu_high_school_mno2.ValueMember = "school_name"
         '
         'maininc_chi_edu_mid_school_mno2
         '
@@ -2816,6 +3051,7 @@ Partial Class Form1
         Me.maininc_chi_edu_mid_school_mno2.Name = "maininc_chi_edu_mid_school_mno2"
         Me.maininc_chi_edu_mid_school_mno2.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_mid_school_mno2.TabIndex = 6
+        Me.maininc_chi_edu_mid_school_mno2.ValueMember = "school_name"
         '
         'maininc_chi_edu_ele_school_mno2
         '
@@ -2827,6 +3063,7 @@ Partial Class Form1
         Me.maininc_chi_edu_ele_school_mno2.Name = "maininc_chi_edu_ele_school_mno2"
         Me.maininc_chi_edu_ele_school_mno2.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_ele_school_mno2.TabIndex = 7
+        Me.maininc_chi_edu_ele_school_mno2.ValueMember = "school_name"
         '
         'maininc_chi_edu_kind_school_mno2
         '
@@ -2838,6 +3075,7 @@ Partial Class Form1
         Me.maininc_chi_edu_kind_school_mno2.Name = "maininc_chi_edu_kind_school_mno2"
         Me.maininc_chi_edu_kind_school_mno2.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_kind_school_mno2.TabIndex = 8
+        Me.maininc_chi_edu_kind_school_mno2.ValueMember = "school_name"
         '
         'maininc_chi_edu_school_type_label2
         '
@@ -3047,6 +3285,7 @@ Partial Class Form1
         Me.maininc_chi_edu_area_mno1.Name = "maininc_chi_edu_area_mno1"
         Me.maininc_chi_edu_area_mno1.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_area_mno1.TabIndex = 0
+        Me.maininc_chi_edu_area_mno1.ValueMember = "area_name"
         '
         'maininc_chi_edu_area_label1
         '
@@ -3067,6 +3306,7 @@ Partial Class Form1
         Me.maininc_chi_edu_study_mno1.Name = "maininc_chi_edu_study_mno1"
         Me.maininc_chi_edu_study_mno1.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_study_mno1.TabIndex = 2
+        Me.maininc_chi_edu_study_mno1.ValueMember = "study_name"
         '
         'maininc_chi_edu_colleges_label1
         '
@@ -3087,6 +3327,7 @@ Partial Class Form1
         Me.maininc_chi_edu_college_mno1.Name = "maininc_chi_edu_college_mno1"
         Me.maininc_chi_edu_college_mno1.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_college_mno1.TabIndex = 4
+        Me.maininc_chi_edu_college_mno1.ValueMember = "collenge_name"
         '
         'maininc_chi_edu_high_school_mno1
         '
@@ -3098,6 +3339,7 @@ Partial Class Form1
         Me.maininc_chi_edu_high_school_mno1.Name = "maininc_chi_edu_high_school_mno1"
         Me.maininc_chi_edu_high_school_mno1.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_high_school_mno1.TabIndex = 5
+        Me.maininc_chi_edu_high_school_mno1.ValueMember = "school_name"
         '
         'maininc_chi_edu_mid_school_mno1
         '
@@ -3109,6 +3351,7 @@ Partial Class Form1
         Me.maininc_chi_edu_mid_school_mno1.Name = "maininc_chi_edu_mid_school_mno1"
         Me.maininc_chi_edu_mid_school_mno1.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_mid_school_mno1.TabIndex = 6
+        Me.maininc_chi_edu_mid_school_mno1.ValueMember = "school_name"
         '
         'maininc_chi_edu_ele_school_mno1
         '
@@ -3120,6 +3363,7 @@ Partial Class Form1
         Me.maininc_chi_edu_ele_school_mno1.Name = "maininc_chi_edu_ele_school_mno1"
         Me.maininc_chi_edu_ele_school_mno1.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_ele_school_mno1.TabIndex = 7
+        Me.maininc_chi_edu_ele_school_mno1.ValueMember = "school_name"
         '
         'maininc_chi_edu_kind_school_mno1
         '
@@ -3131,6 +3375,7 @@ Partial Class Form1
         Me.maininc_chi_edu_kind_school_mno1.Name = "maininc_chi_edu_kind_school_mno1"
         Me.maininc_chi_edu_kind_school_mno1.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_kind_school_mno1.TabIndex = 8
+        Me.maininc_chi_edu_kind_school_mno1.ValueMember = "school_name"
         '
         'maininc_chi_edu_school_type_label1
         '
@@ -4382,6 +4627,7 @@ Partial Class Form1
         Me.subinc_arrd_found_combo.Name = "subinc_arrd_found_combo"
         Me.subinc_arrd_found_combo.Size = New System.Drawing.Size(100, 20)
         Me.subinc_arrd_found_combo.TabIndex = 1
+        Me.subinc_arrd_found_combo.ValueMember = "prepara_name"
         '
         'subinc_arrd_found
         '
@@ -4453,6 +4699,7 @@ Partial Class Form1
         Me.subinc_arrd_found_c1_combo.Name = "subinc_arrd_found_c1_combo"
         Me.subinc_arrd_found_c1_combo.Size = New System.Drawing.Size(100, 20)
         Me.subinc_arrd_found_c1_combo.TabIndex = 2
+        Me.subinc_arrd_found_c1_combo.ValueMember = "prepara_name"
         '
         'subinc_arrd_found_c1_aft_label
         '
@@ -4546,6 +4793,7 @@ Partial Class Form1
         Me.subinc_arrd_found_c2_combo.Name = "subinc_arrd_found_c2_combo"
         Me.subinc_arrd_found_c2_combo.Size = New System.Drawing.Size(100, 20)
         Me.subinc_arrd_found_c2_combo.TabIndex = 1
+        Me.subinc_arrd_found_c2_combo.ValueMember = "prepara_name"
         '
         'subinc_arrd_found_c2
         '
@@ -4941,6 +5189,7 @@ Partial Class Form1
         Me.subinc_chi_edu_area_mno5.Name = "subinc_chi_edu_area_mno5"
         Me.subinc_chi_edu_area_mno5.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_area_mno5.TabIndex = 0
+        Me.subinc_chi_edu_area_mno5.ValueMember = "area_name"
         '
         'subinc_chi_edu_area_label5
         '
@@ -4961,6 +5210,7 @@ Partial Class Form1
         Me.subinc_chi_edu_study_mno5.Name = "subinc_chi_edu_study_mno5"
         Me.subinc_chi_edu_study_mno5.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_study_mno5.TabIndex = 2
+        Me.subinc_chi_edu_study_mno5.ValueMember = "study_name"
         '
         'subinc_chi_edu_colleges_label5
         '
@@ -4981,6 +5231,7 @@ Partial Class Form1
         Me.subinc_chi_edu_college_mno5.Name = "subinc_chi_edu_college_mno5"
         Me.subinc_chi_edu_college_mno5.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_college_mno5.TabIndex = 4
+        Me.subinc_chi_edu_college_mno5.ValueMember = "collenge_name"
         '
         'subinc_chi_edu_high_school_mno5
         '
@@ -4992,6 +5243,7 @@ Partial Class Form1
         Me.subinc_chi_edu_high_school_mno5.Name = "subinc_chi_edu_high_school_mno5"
         Me.subinc_chi_edu_high_school_mno5.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_high_school_mno5.TabIndex = 5
+        Me.subinc_chi_edu_high_school_mno5.ValueMember = "school_name"
         '
         'subinc_chi_edu_mid_school_mno5
         '
@@ -5003,6 +5255,7 @@ Partial Class Form1
         Me.subinc_chi_edu_mid_school_mno5.Name = "subinc_chi_edu_mid_school_mno5"
         Me.subinc_chi_edu_mid_school_mno5.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_mid_school_mno5.TabIndex = 6
+        Me.subinc_chi_edu_mid_school_mno5.ValueMember = "school_name"
         '
         'subinc_chi_edu_ele_school_mno5
         '
@@ -5014,6 +5267,7 @@ Partial Class Form1
         Me.subinc_chi_edu_ele_school_mno5.Name = "subinc_chi_edu_ele_school_mno5"
         Me.subinc_chi_edu_ele_school_mno5.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_ele_school_mno5.TabIndex = 7
+        Me.subinc_chi_edu_ele_school_mno5.ValueMember = "school_name"
         '
         'subinc_chi_edu_kind_school_mno5
         '
@@ -5025,6 +5279,7 @@ Partial Class Form1
         Me.subinc_chi_edu_kind_school_mno5.Name = "subinc_chi_edu_kind_school_mno5"
         Me.subinc_chi_edu_kind_school_mno5.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_kind_school_mno5.TabIndex = 8
+        Me.subinc_chi_edu_kind_school_mno5.ValueMember = "school_name"
         '
         'subinc_chi_edu_school_type_label5
         '
@@ -5425,6 +5680,7 @@ Partial Class Form1
         Me.subinc_chi_edu_area_mno8.Name = "subinc_chi_edu_area_mno8"
         Me.subinc_chi_edu_area_mno8.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_area_mno8.TabIndex = 0
+        Me.subinc_chi_edu_area_mno8.ValueMember = "area_name"
         '
         'subinc_chi_edu_area_label8
         '
@@ -5445,6 +5701,7 @@ Partial Class Form1
         Me.subinc_chi_edu_study_mno8.Name = "subinc_chi_edu_study_mno8"
         Me.subinc_chi_edu_study_mno8.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_study_mno8.TabIndex = 2
+        Me.subinc_chi_edu_study_mno8.ValueMember = "study_name"
         '
         'subinc_chi_edu_colleges_label8
         '
@@ -5465,6 +5722,7 @@ Partial Class Form1
         Me.subinc_chi_edu_college_mno8.Name = "subinc_chi_edu_college_mno8"
         Me.subinc_chi_edu_college_mno8.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_college_mno8.TabIndex = 4
+        Me.subinc_chi_edu_college_mno8.ValueMember = "collenge_name"
         '
         'subinc_chi_edu_high_school_mno8
         '
@@ -5476,6 +5734,7 @@ Partial Class Form1
         Me.subinc_chi_edu_high_school_mno8.Name = "subinc_chi_edu_high_school_mno8"
         Me.subinc_chi_edu_high_school_mno8.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_high_school_mno8.TabIndex = 5
+        Me.subinc_chi_edu_high_school_mno8.ValueMember = "school_name"
         '
         'subinc_chi_edu_mid_school_mno8
         '
@@ -5487,6 +5746,7 @@ Partial Class Form1
         Me.subinc_chi_edu_mid_school_mno8.Name = "subinc_chi_edu_mid_school_mno8"
         Me.subinc_chi_edu_mid_school_mno8.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_mid_school_mno8.TabIndex = 6
+        Me.subinc_chi_edu_mid_school_mno8.ValueMember = "school_name"
         '
         'subinc_chi_edu_ele_school_mno8
         '
@@ -5498,6 +5758,7 @@ Partial Class Form1
         Me.subinc_chi_edu_ele_school_mno8.Name = "subinc_chi_edu_ele_school_mno8"
         Me.subinc_chi_edu_ele_school_mno8.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_ele_school_mno8.TabIndex = 7
+        Me.subinc_chi_edu_ele_school_mno8.ValueMember = "school_name"
         '
         'subinc_chi_edu_kind_school_mno8
         '
@@ -5509,6 +5770,7 @@ Partial Class Form1
         Me.subinc_chi_edu_kind_school_mno8.Name = "subinc_chi_edu_kind_school_mno8"
         Me.subinc_chi_edu_kind_school_mno8.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_kind_school_mno8.TabIndex = 8
+        Me.subinc_chi_edu_kind_school_mno8.ValueMember = "school_name"
         '
         'subinc_chi_edu_school_type_label8
         '
@@ -5909,6 +6171,7 @@ Partial Class Form1
         Me.subinc_chi_edu_area_mno7.Name = "subinc_chi_edu_area_mno7"
         Me.subinc_chi_edu_area_mno7.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_area_mno7.TabIndex = 0
+        Me.subinc_chi_edu_area_mno7.ValueMember = "area_name"
         '
         'subinc_chi_edu_area_label7
         '
@@ -5929,6 +6192,7 @@ Partial Class Form1
         Me.subinc_chi_edu_study_mno7.Name = "subinc_chi_edu_study_mno7"
         Me.subinc_chi_edu_study_mno7.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_study_mno7.TabIndex = 2
+        Me.subinc_chi_edu_study_mno7.ValueMember = "study_name"
         '
         'subinc_chi_edu_colleges_label7
         '
@@ -5949,6 +6213,7 @@ Partial Class Form1
         Me.subinc_chi_edu_college_mno7.Name = "subinc_chi_edu_college_mno7"
         Me.subinc_chi_edu_college_mno7.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_college_mno7.TabIndex = 4
+        Me.subinc_chi_edu_college_mno7.ValueMember = "collenge_name"
         '
         'subinc_chi_edu_high_school_mno7
         '
@@ -5960,6 +6225,7 @@ Partial Class Form1
         Me.subinc_chi_edu_high_school_mno7.Name = "subinc_chi_edu_high_school_mno7"
         Me.subinc_chi_edu_high_school_mno7.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_high_school_mno7.TabIndex = 5
+        Me.subinc_chi_edu_high_school_mno7.ValueMember = "school_name"
         '
         'subinc_chi_edu_mid_school_mno7
         '
@@ -5971,6 +6237,7 @@ Partial Class Form1
         Me.subinc_chi_edu_mid_school_mno7.Name = "subinc_chi_edu_mid_school_mno7"
         Me.subinc_chi_edu_mid_school_mno7.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_mid_school_mno7.TabIndex = 6
+        Me.subinc_chi_edu_mid_school_mno7.ValueMember = "school_name"
         '
         'subinc_chi_edu_ele_school_mno7
         '
@@ -5982,6 +6249,7 @@ Partial Class Form1
         Me.subinc_chi_edu_ele_school_mno7.Name = "subinc_chi_edu_ele_school_mno7"
         Me.subinc_chi_edu_ele_school_mno7.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_ele_school_mno7.TabIndex = 7
+        Me.subinc_chi_edu_ele_school_mno7.ValueMember = "school_name"
         '
         'subinc_chi_edu_kind_school_mno7
         '
@@ -5993,6 +6261,7 @@ Partial Class Form1
         Me.subinc_chi_edu_kind_school_mno7.Name = "subinc_chi_edu_kind_school_mno7"
         Me.subinc_chi_edu_kind_school_mno7.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_kind_school_mno7.TabIndex = 8
+        Me.subinc_chi_edu_kind_school_mno7.ValueMember = "school_name"
         '
         'subinc_chi_edu_school_type_label7
         '
@@ -6393,6 +6662,7 @@ Partial Class Form1
         Me.subinc_chi_edu_ele_school_mno6.Name = "subinc_chi_edu_ele_school_mno6"
         Me.subinc_chi_edu_ele_school_mno6.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_ele_school_mno6.TabIndex = 0
+        Me.subinc_chi_edu_ele_school_mno6.ValueMember = "school_name"
         '
         'subinc_chi_edu_kind_school_mno6
         '
@@ -6404,6 +6674,7 @@ Partial Class Form1
         Me.subinc_chi_edu_kind_school_mno6.Name = "subinc_chi_edu_kind_school_mno6"
         Me.subinc_chi_edu_kind_school_mno6.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_kind_school_mno6.TabIndex = 1
+        Me.subinc_chi_edu_kind_school_mno6.ValueMember = "school_name"
         '
         'subinc_chi_edu_school_type_label6
         '
@@ -6469,6 +6740,7 @@ Partial Class Form1
         Me.subinc_chi_edu_area_mno6.Name = "subinc_chi_edu_area_mno6"
         Me.subinc_chi_edu_area_mno6.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_area_mno6.TabIndex = 8
+        Me.subinc_chi_edu_area_mno6.ValueMember = "area_name"
         '
         'subinc_chi_edu_area_label6
         '
@@ -6489,6 +6761,7 @@ Partial Class Form1
         Me.subinc_chi_edu_study_mno6.Name = "subinc_chi_edu_study_mno6"
         Me.subinc_chi_edu_study_mno6.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_study_mno6.TabIndex = 10
+        Me.subinc_chi_edu_study_mno6.ValueMember = "study_name"
         '
         'subinc_chi_edu_colleges_label6
         '
@@ -6509,6 +6782,7 @@ Partial Class Form1
         Me.subinc_chi_edu_college_mno6.Name = "subinc_chi_edu_college_mno6"
         Me.subinc_chi_edu_college_mno6.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_college_mno6.TabIndex = 12
+        Me.subinc_chi_edu_college_mno6.ValueMember = "collenge_name"
         '
         'subinc_chi_edu_high_school_mno6
         '
@@ -6520,6 +6794,7 @@ Partial Class Form1
         Me.subinc_chi_edu_high_school_mno6.Name = "subinc_chi_edu_high_school_mno6"
         Me.subinc_chi_edu_high_school_mno6.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_high_school_mno6.TabIndex = 13
+        Me.subinc_chi_edu_high_school_mno6.ValueMember = "school_name"
         '
         'subinc_chi_edu_mid_school_mno6
         '
@@ -6531,6 +6806,7 @@ Partial Class Form1
         Me.subinc_chi_edu_mid_school_mno6.Name = "subinc_chi_edu_mid_school_mno6"
         Me.subinc_chi_edu_mid_school_mno6.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_mid_school_mno6.TabIndex = 14
+        Me.subinc_chi_edu_mid_school_mno6.ValueMember = "school_name"
         '
         'subinc_chi_edu_all_val_panel6
         '
@@ -6877,6 +7153,7 @@ Partial Class Form1
         Me.subinc_chi_edu_area_mno4.Name = "subinc_chi_edu_area_mno4"
         Me.subinc_chi_edu_area_mno4.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_area_mno4.TabIndex = 0
+        Me.subinc_chi_edu_area_mno4.ValueMember = "area_name"
         '
         'subinc_chi_edu_area_label4
         '
@@ -6897,6 +7174,7 @@ Partial Class Form1
         Me.subinc_chi_edu_study_mno4.Name = "subinc_chi_edu_study_mno4"
         Me.subinc_chi_edu_study_mno4.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_study_mno4.TabIndex = 2
+        Me.subinc_chi_edu_study_mno4.ValueMember = "study_name"
         '
         'subinc_chi_edu_colleges_label4
         '
@@ -6917,6 +7195,7 @@ Partial Class Form1
         Me.subinc_chi_edu_college_mno4.Name = "subinc_chi_edu_college_mno4"
         Me.subinc_chi_edu_college_mno4.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_college_mno4.TabIndex = 4
+        Me.subinc_chi_edu_college_mno4.ValueMember = "collenge_name"
         '
         'subinc_chi_edu_high_school_mno4
         '
@@ -6928,6 +7207,7 @@ Partial Class Form1
         Me.subinc_chi_edu_high_school_mno4.Name = "subinc_chi_edu_high_school_mno4"
         Me.subinc_chi_edu_high_school_mno4.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_high_school_mno4.TabIndex = 5
+        Me.subinc_chi_edu_high_school_mno4.ValueMember = "school_name"
         '
         'subinc_chi_edu_mid_school_mno4
         '
@@ -6939,6 +7219,7 @@ Partial Class Form1
         Me.subinc_chi_edu_mid_school_mno4.Name = "subinc_chi_edu_mid_school_mno4"
         Me.subinc_chi_edu_mid_school_mno4.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_mid_school_mno4.TabIndex = 6
+        Me.subinc_chi_edu_mid_school_mno4.ValueMember = "school_name"
         '
         'subinc_chi_edu_ele_school_mno4
         '
@@ -6950,6 +7231,7 @@ Partial Class Form1
         Me.subinc_chi_edu_ele_school_mno4.Name = "subinc_chi_edu_ele_school_mno4"
         Me.subinc_chi_edu_ele_school_mno4.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_ele_school_mno4.TabIndex = 7
+        Me.subinc_chi_edu_ele_school_mno4.ValueMember = "school_name"
         '
         'subinc_chi_edu_kind_school_mno4
         '
@@ -6961,6 +7243,7 @@ Partial Class Form1
         Me.subinc_chi_edu_kind_school_mno4.Name = "subinc_chi_edu_kind_school_mno4"
         Me.subinc_chi_edu_kind_school_mno4.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_kind_school_mno4.TabIndex = 8
+        Me.subinc_chi_edu_kind_school_mno4.ValueMember = "school_name"
         '
         'subinc_chi_edu_school_type_label4
         '
@@ -7361,6 +7644,7 @@ Partial Class Form1
         Me.subinc_chi_edu_area_mno3.Name = "subinc_chi_edu_area_mno3"
         Me.subinc_chi_edu_area_mno3.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_area_mno3.TabIndex = 0
+        Me.subinc_chi_edu_area_mno3.ValueMember = "area_name"
         '
         'subinc_chi_edu_area_label3
         '
@@ -7381,6 +7665,7 @@ Partial Class Form1
         Me.subinc_chi_edu_study_mno3.Name = "subinc_chi_edu_study_mno3"
         Me.subinc_chi_edu_study_mno3.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_study_mno3.TabIndex = 2
+        Me.subinc_chi_edu_study_mno3.ValueMember = "study_name"
         '
         'subinc_chi_edu_colleges_label3
         '
@@ -7401,6 +7686,7 @@ Partial Class Form1
         Me.subinc_chi_edu_college_mno3.Name = "subinc_chi_edu_college_mno3"
         Me.subinc_chi_edu_college_mno3.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_college_mno3.TabIndex = 4
+        Me.subinc_chi_edu_college_mno3.ValueMember = "collenge_name"
         '
         'subinc_chi_edu_high_school_mno3
         '
@@ -7412,6 +7698,7 @@ Partial Class Form1
         Me.subinc_chi_edu_high_school_mno3.Name = "subinc_chi_edu_high_school_mno3"
         Me.subinc_chi_edu_high_school_mno3.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_high_school_mno3.TabIndex = 5
+        Me.subinc_chi_edu_high_school_mno3.ValueMember = "school_name"
         '
         'subinc_chi_edu_mid_school_mno3
         '
@@ -7423,6 +7710,7 @@ Partial Class Form1
         Me.subinc_chi_edu_mid_school_mno3.Name = "subinc_chi_edu_mid_school_mno3"
         Me.subinc_chi_edu_mid_school_mno3.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_mid_school_mno3.TabIndex = 6
+        Me.subinc_chi_edu_mid_school_mno3.ValueMember = "school_name"
         '
         'subinc_chi_edu_ele_school_mno3
         '
@@ -7434,6 +7722,7 @@ Partial Class Form1
         Me.subinc_chi_edu_ele_school_mno3.Name = "subinc_chi_edu_ele_school_mno3"
         Me.subinc_chi_edu_ele_school_mno3.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_ele_school_mno3.TabIndex = 7
+        Me.subinc_chi_edu_ele_school_mno3.ValueMember = "school_name"
         '
         'subinc_chi_edu_kind_school_mno3
         '
@@ -7445,6 +7734,7 @@ Partial Class Form1
         Me.subinc_chi_edu_kind_school_mno3.Name = "subinc_chi_edu_kind_school_mno3"
         Me.subinc_chi_edu_kind_school_mno3.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_kind_school_mno3.TabIndex = 8
+        Me.subinc_chi_edu_kind_school_mno3.ValueMember = "school_name"
         '
         'subinc_chi_edu_school_type_label3
         '
@@ -7845,6 +8135,7 @@ Partial Class Form1
         Me.subinc_chi_edu_area_mno2.Name = "subinc_chi_edu_area_mno2"
         Me.subinc_chi_edu_area_mno2.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_area_mno2.TabIndex = 0
+        Me.subinc_chi_edu_area_mno2.ValueMember = "area_name"
         '
         'subinc_chi_edu_area_label2
         '
@@ -7865,6 +8156,7 @@ Partial Class Form1
         Me.subinc_chi_edu_study_mno2.Name = "subinc_chi_edu_study_mno2"
         Me.subinc_chi_edu_study_mno2.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_study_mno2.TabIndex = 2
+        Me.subinc_chi_edu_study_mno2.ValueMember = "study_name"
         '
         'subinc_chi_edu_colleges_label2
         '
@@ -7885,6 +8177,7 @@ Partial Class Form1
         Me.subinc_chi_edu_college_mno2.Name = "subinc_chi_edu_college_mno2"
         Me.subinc_chi_edu_college_mno2.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_college_mno2.TabIndex = 4
+        Me.subinc_chi_edu_college_mno2.ValueMember = "collenge_name"
         '
         'subinc_chi_edu_high_school_mno2
         '
@@ -7896,6 +8189,7 @@ Partial Class Form1
         Me.subinc_chi_edu_high_school_mno2.Name = "subinc_chi_edu_high_school_mno2"
         Me.subinc_chi_edu_high_school_mno2.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_high_school_mno2.TabIndex = 5
+        Me.subinc_chi_edu_high_school_mno2.ValueMember = "school_name"
         '
         'subinc_chi_edu_mid_school_mno2
         '
@@ -7907,6 +8201,7 @@ Partial Class Form1
         Me.subinc_chi_edu_mid_school_mno2.Name = "subinc_chi_edu_mid_school_mno2"
         Me.subinc_chi_edu_mid_school_mno2.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_mid_school_mno2.TabIndex = 6
+        Me.subinc_chi_edu_mid_school_mno2.ValueMember = "school_name"
         '
         'subinc_chi_edu_ele_school_mno2
         '
@@ -7918,6 +8213,7 @@ Partial Class Form1
         Me.subinc_chi_edu_ele_school_mno2.Name = "subinc_chi_edu_ele_school_mno2"
         Me.subinc_chi_edu_ele_school_mno2.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_ele_school_mno2.TabIndex = 7
+        Me.subinc_chi_edu_ele_school_mno2.ValueMember = "school_name"
         '
         'subinc_chi_edu_kind_school_mno2
         '
@@ -7929,6 +8225,7 @@ Partial Class Form1
         Me.subinc_chi_edu_kind_school_mno2.Name = "subinc_chi_edu_kind_school_mno2"
         Me.subinc_chi_edu_kind_school_mno2.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_kind_school_mno2.TabIndex = 8
+        Me.subinc_chi_edu_kind_school_mno2.ValueMember = "school_name"
         '
         'subinc_chi_edu_school_type_label2
         '
@@ -8329,6 +8626,7 @@ Partial Class Form1
         Me.subinc_chi_edu_area_mno1.Name = "subinc_chi_edu_area_mno1"
         Me.subinc_chi_edu_area_mno1.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_area_mno1.TabIndex = 0
+        Me.subinc_chi_edu_area_mno1.ValueMember = "area_name"
         '
         'subinc_chi_edu_area_label1
         '
@@ -8349,6 +8647,7 @@ Partial Class Form1
         Me.subinc_chi_edu_study_mno1.Name = "subinc_chi_edu_study_mno1"
         Me.subinc_chi_edu_study_mno1.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_study_mno1.TabIndex = 2
+        Me.subinc_chi_edu_study_mno1.ValueMember = "study_name"
         '
         'subinc_chi_edu_colleges_label1
         '
@@ -8369,6 +8668,7 @@ Partial Class Form1
         Me.subinc_chi_edu_college_mno1.Name = "subinc_chi_edu_college_mno1"
         Me.subinc_chi_edu_college_mno1.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_college_mno1.TabIndex = 4
+        Me.subinc_chi_edu_college_mno1.ValueMember = "collenge_name"
         '
         'subinc_chi_edu_high_school_mno1
         '
@@ -8380,6 +8680,7 @@ Partial Class Form1
         Me.subinc_chi_edu_high_school_mno1.Name = "subinc_chi_edu_high_school_mno1"
         Me.subinc_chi_edu_high_school_mno1.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_high_school_mno1.TabIndex = 5
+        Me.subinc_chi_edu_high_school_mno1.ValueMember = "school_name"
         '
         'subinc_chi_edu_mid_school_mno1
         '
@@ -8391,6 +8692,7 @@ Partial Class Form1
         Me.subinc_chi_edu_mid_school_mno1.Name = "subinc_chi_edu_mid_school_mno1"
         Me.subinc_chi_edu_mid_school_mno1.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_mid_school_mno1.TabIndex = 6
+        Me.subinc_chi_edu_mid_school_mno1.ValueMember = "school_name"
         '
         'subinc_chi_edu_ele_school_mno1
         '
@@ -8402,6 +8704,7 @@ Partial Class Form1
         Me.subinc_chi_edu_ele_school_mno1.Name = "subinc_chi_edu_ele_school_mno1"
         Me.subinc_chi_edu_ele_school_mno1.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_ele_school_mno1.TabIndex = 7
+        Me.subinc_chi_edu_ele_school_mno1.ValueMember = "school_name"
         '
         'subinc_chi_edu_kind_school_mno1
         '
@@ -8413,6 +8716,7 @@ Partial Class Form1
         Me.subinc_chi_edu_kind_school_mno1.Name = "subinc_chi_edu_kind_school_mno1"
         Me.subinc_chi_edu_kind_school_mno1.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_kind_school_mno1.TabIndex = 8
+        Me.subinc_chi_edu_kind_school_mno1.ValueMember = "school_name"
         '
         'subinc_chi_edu_school_type_label1
         '
@@ -8999,312 +9303,6 @@ Partial Class Form1
         Me.Death_retire_50_label.Size = New System.Drawing.Size(108, 12)
         Me.Death_retire_50_label.TabIndex = 4
         Me.Death_retire_50_label.Text = "死亡退職金（50代）"
-        '
-        'Bedrid_yea_val_label
-        '
-        Me.Bedrid_yea_val_label.AutoSize = True
-        Me.Bedrid_yea_val_label.Location = New System.Drawing.Point(610, 2)
-        Me.Bedrid_yea_val_label.Name = "Bedrid_yea_val_label"
-        Me.Bedrid_yea_val_label.Size = New System.Drawing.Size(108, 12)
-        Me.Bedrid_yea_val_label.TabIndex = 5
-        Me.Bedrid_yea_val_label.Text = "就業不能給付年額"
-        '
-        'Bedrid_bene_year_label
-        '
-        Me.Bedrid_bene_year_label.AutoSize = True
-        Me.Bedrid_bene_year_label.Location = New System.Drawing.Point(720, 2)
-        Me.Bedrid_bene_year_label.Name = "Bedrid_bene_year_label"
-        Me.Bedrid_bene_year_label.Size = New System.Drawing.Size(108, 12)
-        Me.Bedrid_bene_year_label.TabIndex = 6
-        Me.Bedrid_bene_year_label.Text = "給付年数"
-        '
-        'Panel130
-        '
-        Me.Panel130.Location = New System.Drawing.Point(0, 0)
-        Me.Panel130.Name = "Panel130"
-        Me.Panel130.Size = New System.Drawing.Size(1, 1)
-        Me.Panel130.TabIndex = 2
-        Me.Panel130.Visible = False
-        '
-        'bus_bene_panel
-        '
-        Me.bus_bene_panel.Controls.Add(Me.Bedrid_yea_valTextBox1)
-        Me.bus_bene_panel.Controls.Add(Me.Bus_bene_fs_noTextBox1)
-        Me.bus_bene_panel.Controls.Add(Me.Bedrid_bene_yearTextBox1)
-        Me.bus_bene_panel.Controls.Add(Me.Death_retire_50TextBox1)
-        Me.bus_bene_panel.Controls.Add(Me.Death_retire_40TextBox1)
-        Me.bus_bene_panel.Controls.Add(Me.Death_retire_30TextBox1)
-        Me.bus_bene_panel.Controls.Add(Me.Death_retire_20TextBox1)
-        Me.bus_bene_panel.Controls.Add(Me.Bedrid_bene_val_label)
-        Me.bus_bene_panel.Location = New System.Drawing.Point(6, 58)
-        Me.bus_bene_panel.Name = "bus_bene_panel"
-        Me.bus_bene_panel.Size = New System.Drawing.Size(963, 24)
-        Me.bus_bene_panel.TabIndex = 3
-        '
-        'Bedrid_yea_valTextBox1
-        '
-        Me.Bedrid_yea_valTextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BusbenetblBindingSource, "bedrid_yea_val", True))
-        Me.Bedrid_yea_valTextBox1.Location = New System.Drawing.Point(610, 2)
-        Me.Bedrid_yea_valTextBox1.Name = "Bedrid_yea_valTextBox1"
-        Me.Bedrid_yea_valTextBox1.Size = New System.Drawing.Size(100, 19)
-        Me.Bedrid_yea_valTextBox1.TabIndex = 0
-        '
-        'Bus_bene_fs_noTextBox1
-        '
-        Me.Bus_bene_fs_noTextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BusbenetblBindingSource, "bus_bene_fs_no", True))
-        Me.Bus_bene_fs_noTextBox1.Location = New System.Drawing.Point(60, 2)
-        Me.Bus_bene_fs_noTextBox1.Name = "Bus_bene_fs_noTextBox1"
-        Me.Bus_bene_fs_noTextBox1.Size = New System.Drawing.Size(100, 19)
-        Me.Bus_bene_fs_noTextBox1.TabIndex = 1
-        '
-        'Bedrid_bene_yearTextBox1
-        '
-        Me.Bedrid_bene_yearTextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BusbenetblBindingSource, "bedrid_bene_year", True))
-        Me.Bedrid_bene_yearTextBox1.Location = New System.Drawing.Point(720, 2)
-        Me.Bedrid_bene_yearTextBox1.Name = "Bedrid_bene_yearTextBox1"
-        Me.Bedrid_bene_yearTextBox1.Size = New System.Drawing.Size(100, 19)
-        Me.Bedrid_bene_yearTextBox1.TabIndex = 2
-        '
-        'Death_retire_50TextBox1
-        '
-        Me.Death_retire_50TextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BusbenetblBindingSource, "death_retire_50", True))
-        Me.Death_retire_50TextBox1.Location = New System.Drawing.Point(500, 2)
-        Me.Death_retire_50TextBox1.Name = "Death_retire_50TextBox1"
-        Me.Death_retire_50TextBox1.Size = New System.Drawing.Size(100, 19)
-        Me.Death_retire_50TextBox1.TabIndex = 3
-        '
-        'Death_retire_40TextBox1
-        '
-        Me.Death_retire_40TextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BusbenetblBindingSource, "death_retire_40", True))
-        Me.Death_retire_40TextBox1.Location = New System.Drawing.Point(390, 2)
-        Me.Death_retire_40TextBox1.Name = "Death_retire_40TextBox1"
-        Me.Death_retire_40TextBox1.Size = New System.Drawing.Size(100, 19)
-        Me.Death_retire_40TextBox1.TabIndex = 4
-        '
-        'Death_retire_30TextBox1
-        '
-        Me.Death_retire_30TextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BusbenetblBindingSource, "death_retire_30", True))
-        Me.Death_retire_30TextBox1.Location = New System.Drawing.Point(280, 2)
-        Me.Death_retire_30TextBox1.Name = "Death_retire_30TextBox1"
-        Me.Death_retire_30TextBox1.Size = New System.Drawing.Size(100, 19)
-        Me.Death_retire_30TextBox1.TabIndex = 5
-        '
-        'Death_retire_20TextBox1
-        '
-        Me.Death_retire_20TextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BusbenetblBindingSource, "death_retire_20", True))
-        Me.Death_retire_20TextBox1.Location = New System.Drawing.Point(170, 2)
-        Me.Death_retire_20TextBox1.Name = "Death_retire_20TextBox1"
-        Me.Death_retire_20TextBox1.Size = New System.Drawing.Size(100, 19)
-        Me.Death_retire_20TextBox1.TabIndex = 6
-        '
-        'Bedrid_bene_val_label
-        '
-        Me.Bedrid_bene_val_label.AutoSize = True
-        Me.Bedrid_bene_val_label.Location = New System.Drawing.Point(3, 6)
-        Me.Bedrid_bene_val_label.Name = "Bedrid_bene_val_label"
-        Me.Bedrid_bene_val_label.Size = New System.Drawing.Size(50, 12)
-        Me.Bedrid_bene_val_label.TabIndex = 7
-        Me.Bedrid_bene_val_label.Text = "本人"
-        '
-        'bus_bene_panel2
-        '
-        Me.bus_bene_panel2.Controls.Add(Me.Bedrid_yea_yearTextBox2)
-        Me.bus_bene_panel2.Controls.Add(Me.Death_retire_50TextBox2)
-        Me.bus_bene_panel2.Controls.Add(Me.Death_retire_40TextBox2)
-        Me.bus_bene_panel2.Controls.Add(Me.Death_retire_30TextBox2)
-        Me.bus_bene_panel2.Controls.Add(Me.Bedrid_yea_valTextBox2)
-        Me.bus_bene_panel2.Controls.Add(Me.Death_retire_20TextBox2)
-        Me.bus_bene_panel2.Controls.Add(Me.Bus_bene_fs_noTextBox2)
-        Me.bus_bene_panel2.Controls.Add(Me.Bedrid_bene_val_label2)
-        Me.bus_bene_panel2.Location = New System.Drawing.Point(6, 86)
-        Me.bus_bene_panel2.Name = "bus_bene_panel2"
-        Me.bus_bene_panel2.Size = New System.Drawing.Size(963, 24)
-        Me.bus_bene_panel2.TabIndex = 4
-        '
-        'Bedrid_yea_yearTextBox2
-        '
-        Me.Bedrid_yea_yearTextBox2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Busbenetbl1BindingSource, "bedrid_bene_year", True))
-        Me.Bedrid_yea_yearTextBox2.Location = New System.Drawing.Point(720, 2)
-        Me.Bedrid_yea_yearTextBox2.Name = "Bedrid_yea_yearTextBox2"
-        Me.Bedrid_yea_yearTextBox2.Size = New System.Drawing.Size(100, 19)
-        Me.Bedrid_yea_yearTextBox2.TabIndex = 0
-        '
-        'Death_retire_50TextBox2
-        '
-        Me.Death_retire_50TextBox2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Busbenetbl1BindingSource, "death_retire_50", True))
-        Me.Death_retire_50TextBox2.Location = New System.Drawing.Point(500, 2)
-        Me.Death_retire_50TextBox2.Name = "Death_retire_50TextBox2"
-        Me.Death_retire_50TextBox2.Size = New System.Drawing.Size(100, 19)
-        Me.Death_retire_50TextBox2.TabIndex = 1
-        '
-        'Death_retire_40TextBox2
-        '
-        Me.Death_retire_40TextBox2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Busbenetbl1BindingSource, "death_retire_40", True))
-        Me.Death_retire_40TextBox2.Location = New System.Drawing.Point(390, 2)
-        Me.Death_retire_40TextBox2.Name = "Death_retire_40TextBox2"
-        Me.Death_retire_40TextBox2.Size = New System.Drawing.Size(100, 19)
-        Me.Death_retire_40TextBox2.TabIndex = 2
-        '
-        'Death_retire_30TextBox2
-        '
-        Me.Death_retire_30TextBox2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Busbenetbl1BindingSource, "death_retire_30", True))
-        Me.Death_retire_30TextBox2.Location = New System.Drawing.Point(280, 2)
-        Me.Death_retire_30TextBox2.Name = "Death_retire_30TextBox2"
-        Me.Death_retire_30TextBox2.Size = New System.Drawing.Size(100, 19)
-        Me.Death_retire_30TextBox2.TabIndex = 3
-        '
-        'Bedrid_yea_valTextBox2
-        '
-        Me.Bedrid_yea_valTextBox2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Busbenetbl1BindingSource, "bedrid_yea_val", True))
-        Me.Bedrid_yea_valTextBox2.Location = New System.Drawing.Point(610, 2)
-        Me.Bedrid_yea_valTextBox2.Name = "Bedrid_yea_valTextBox2"
-        Me.Bedrid_yea_valTextBox2.Size = New System.Drawing.Size(100, 19)
-        Me.Bedrid_yea_valTextBox2.TabIndex = 4
-        '
-        'Death_retire_20TextBox2
-        '
-        Me.Death_retire_20TextBox2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Busbenetbl1BindingSource, "death_retire_20", True))
-        Me.Death_retire_20TextBox2.Location = New System.Drawing.Point(170, 2)
-        Me.Death_retire_20TextBox2.Name = "Death_retire_20TextBox2"
-        Me.Death_retire_20TextBox2.Size = New System.Drawing.Size(100, 19)
-        Me.Death_retire_20TextBox2.TabIndex = 5
-        '
-        'Bus_bene_fs_noTextBox2
-        '
-        Me.Bus_bene_fs_noTextBox2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Busbenetbl1BindingSource, "bus_bene_fs_no", True))
-        Me.Bus_bene_fs_noTextBox2.Location = New System.Drawing.Point(60, 2)
-        Me.Bus_bene_fs_noTextBox2.Name = "Bus_bene_fs_noTextBox2"
-        Me.Bus_bene_fs_noTextBox2.Size = New System.Drawing.Size(100, 19)
-        Me.Bus_bene_fs_noTextBox2.TabIndex = 6
-        '
-        'Bedrid_bene_val_label2
-        '
-        Me.Bedrid_bene_val_label2.AutoSize = True
-        Me.Bedrid_bene_val_label2.Location = New System.Drawing.Point(3, 6)
-        Me.Bedrid_bene_val_label2.Name = "Bedrid_bene_val_label2"
-        Me.Bedrid_bene_val_label2.Size = New System.Drawing.Size(50, 12)
-        Me.Bedrid_bene_val_label2.TabIndex = 7
-        Me.Bedrid_bene_val_label2.Text = "配偶者"
-        '
-        'eme_loan_group
-        '
-        Me.eme_loan_group.Controls.Add(Me.eme_loan_chk)
-        Me.eme_loan_group.Controls.Add(Me.eme_loan_text)
-        Me.eme_loan_group.Controls.Add(Me.eme_loan_datalist)
-        Me.eme_loan_group.Location = New System.Drawing.Point(3, 456)
-        Me.eme_loan_group.Name = "eme_loan_group"
-        Me.eme_loan_group.Size = New System.Drawing.Size(975, 181)
-        Me.eme_loan_group.TabIndex = 3
-        Me.eme_loan_group.TabStop = False
-        Me.eme_loan_group.Text = " 住宅ローン以外のローン "
-        '
-        'eme_loan_chk
-        '
-        Me.eme_loan_chk.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Fampattblf1BindingSource, "eme_loan_chk", True))
-        Me.eme_loan_chk.AutoSize = True
-        Me.eme_loan_chk.Location = New System.Drawing.Point(6, 20)
-        Me.eme_loan_chk.Name = "eme_loan_chk"
-        Me.eme_loan_chk.Size = New System.Drawing.Size(65, 16)
-        Me.eme_loan_chk.TabIndex = 0
-        Me.eme_loan_chk.Text = "該当なし"
-        Me.eme_loan_chk.UseVisualStyleBackColor = True
-        '
-        'eme_loan_text
-        '
-        Me.eme_loan_text.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Fampattblf1BindingSource, "eme_loan_all", True))
-        Me.eme_loan_text.Location = New System.Drawing.Point(77, 18)
-        Me.eme_loan_text.Name = "eme_loan_text"
-        Me.eme_loan_text.ReadOnly = True
-        Me.eme_loan_text.Size = New System.Drawing.Size(90, 19)
-        Me.eme_loan_text.TabIndex = 1
-        '
-        'eme_loan_datalist
-        '
-        Me.eme_loan_datalist.AllowUserToResizeRows = False
-        Me.eme_loan_datalist.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.eme_loan_datalist.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.emeloan_mno_colum, Me.emeloan_nominee_colum, Me.emeloan_originalloan_colum, Me.emeloan_lender_colum, Me.repayment_mno, Me.emeloan_borrowrate_colum, Me.emeloan_repaystart_colum, Me.emeloan_repayend_colum, Me.emeloan_annualpay_colum, Me.emeloan_selshouldselmno_colum, Me.emeloan_sposhouldselmno_colum, Me.emeloan_selincapselmno_colum, Me.emeloan_spoincapselmno_colum, Me.IdDataGridViewTextBoxColumn20, Me.emeloan_family_no_colum, Me.emeloan_fami_pat_no_colum, Me.EmeloannoDataGridViewTextBoxColumn})
-        Me.eme_loan_datalist.DataSource = Me.EmeloantblBindingSource
-        Me.eme_loan_datalist.Location = New System.Drawing.Point(6, 41)
-        Me.eme_loan_datalist.Name = "eme_loan_datalist"
-        Me.eme_loan_datalist.RowTemplate.Height = 21
-        Me.eme_loan_datalist.Size = New System.Drawing.Size(963, 130)
-        Me.eme_loan_datalist.TabIndex = 2
-        '
-        'emeloan_mno_colum
-        '
-        Me.emeloan_mno_colum.DataPropertyName = "loan_mno"
-        Me.emeloan_mno_colum.HeaderText = "ローン種類"
-        Me.emeloan_mno_colum.Name = "emeloan_mno_colum"
-        Me.emeloan_mno_colum.Width = 78
-        '
-        'emeloan_nominee_colum
-        '
-        Me.emeloan_nominee_colum.DataPropertyName = "nominee"
-        Me.emeloan_nominee_colum.HeaderText = "名義"
-        Me.emeloan_nominee_colum.Name = "emeloan_nominee_colum"
-        Me.emeloan_nominee_colum.Width = 60
-        '
-        'emeloan_originalloan_colum
-        '
-        Me.emeloan_originalloan_colum.DataPropertyName = "original_loan"
-        Me.emeloan_originalloan_colum.HeaderText = "借入額"
-        Me.emeloan_originalloan_colum.Name = "emeloan_originalloan_colum"
-        Me.emeloan_originalloan_colum.Width = 60
-        '
-        'emeloan_lender_colum
-        '
-        Me.emeloan_lender_colum.DataPropertyName = "lender"
-        Me.emeloan_lender_colum.HeaderText = "借入先"
-        Me.emeloan_lender_colum.Name = "emeloan_lender_colum"
-        Me.emeloan_lender_colum.Width = 60
-        '
-        'repayment_mno
-        '
-        Me.repayment_mno.DataSource = Me.RepaymentmstBindingSource
-        Me.repayment_mno.DataPropertyName = "repayment_mno"
-        Me.repayment_mno.DisplayMember = "repayment"
-        Me.repayment_mno.HeaderText = "返済方法"
-        Me.repayment_mno.Name = "repayment_mno"
-        Me.repayment_mno.ValueMember = "repayment"
-        Me.repayment_mno.Width = 66
-        '
-        'emeloan_borrowrate_colum
-        '
-        Me.emeloan_borrowrate_colum.DataPropertyName = "borrow_rate"
-        Me.emeloan_borrowrate_colum.HeaderText = "金利"
-        Me.emeloan_borrowrate_colum.Name = "emeloan_borrowrate_colum"
-        Me.emeloan_borrowrate_colum.Width = 60
-        '
-        'emeloan_repaystart_colum
-        '
-        Me.emeloan_repaystart_colum.DataPropertyName = "repay_start"
-        Me.emeloan_repaystart_colum.HeaderText = "返済開始"
-        Me.emeloan_repaystart_colum.Name = "emeloan_repaystart_colum"
-        Me.emeloan_repaystart_colum.Width = 66
-        '
-        'emeloan_repayend_colum
-        '
-        Me.emeloan_repayend_colum.DataPropertyName = "repay_end"
-        Me.emeloan_repayend_colum.HeaderText = "返済終了"
-        Me.emeloan_repayend_colum.Name = "emeloan_repayend_colum"
-        Me.emeloan_repayend_colum.Width = 66
-        '
-        'emeloan_annualpay_colum
-        '
-        Me.emeloan_annualpay_colum.DataPropertyName = "annual_pay"
-        Me.emeloan_annualpay_colum.HeaderText = "年間返済額"
-        Me.emeloan_annualpay_colum.Name = "emeloan_annualpay_colum"
-        Me.emeloan_annualpay_colum.Width = 78
-        '
-        'emeloan_selshouldselmno_colum
-        '
-        Me.emeloan_selshouldselmno_colum.DataSource = Me.IfselmstBindingSource
-        Me.emeloan_selshouldselmno_colum.DataPropertyName = "sel_should_sel_mno"
-        Me.emeloan_selshouldselmno_colum.DisplayMember = "if_sel_name"
-        Me.emeloan_selshouldselmno_colum.HeaderText = "本万が一"
-        Me.emeloan_selshouldselmno_colum.Name = "emeloan_selshouldselmno_colum"
-        Me.emeloan_selshouldselmno_colum.ValueMember = "if_sel_name"
-        Me.emeloan_selshouldselmno_colum.Width = 66
     End Sub
 
 End Class

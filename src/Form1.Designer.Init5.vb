@@ -7,6 +7,312 @@ Partial Class Form1
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponentPart5()
         '
+        'Bedrid_yea_val_label
+        '
+        Me.Bedrid_yea_val_label.AutoSize = True
+        Me.Bedrid_yea_val_label.Location = New System.Drawing.Point(610, 2)
+        Me.Bedrid_yea_val_label.Name = "Bedrid_yea_val_label"
+        Me.Bedrid_yea_val_label.Size = New System.Drawing.Size(108, 12)
+        Me.Bedrid_yea_val_label.TabIndex = 5
+        Me.Bedrid_yea_val_label.Text = "就業不能給付年額"
+        '
+        'Bedrid_bene_year_label
+        '
+        Me.Bedrid_bene_year_label.AutoSize = True
+        Me.Bedrid_bene_year_label.Location = New System.Drawing.Point(720, 2)
+        Me.Bedrid_bene_year_label.Name = "Bedrid_bene_year_label"
+        Me.Bedrid_bene_year_label.Size = New System.Drawing.Size(108, 12)
+        Me.Bedrid_bene_year_label.TabIndex = 6
+        Me.Bedrid_bene_year_label.Text = "給付年数"
+        '
+        'Panel130
+        '
+        Me.Panel130.Location = New System.Drawing.Point(0, 0)
+        Me.Panel130.Name = "Panel130"
+        Me.Panel130.Size = New System.Drawing.Size(1, 1)
+        Me.Panel130.TabIndex = 2
+        Me.Panel130.Visible = False
+        '
+        'bus_bene_panel
+        '
+        Me.bus_bene_panel.Controls.Add(Me.Bedrid_yea_valTextBox1)
+        Me.bus_bene_panel.Controls.Add(Me.Bus_bene_fs_noTextBox1)
+        Me.bus_bene_panel.Controls.Add(Me.Bedrid_bene_yearTextBox1)
+        Me.bus_bene_panel.Controls.Add(Me.Death_retire_50TextBox1)
+        Me.bus_bene_panel.Controls.Add(Me.Death_retire_40TextBox1)
+        Me.bus_bene_panel.Controls.Add(Me.Death_retire_30TextBox1)
+        Me.bus_bene_panel.Controls.Add(Me.Death_retire_20TextBox1)
+        Me.bus_bene_panel.Controls.Add(Me.Bedrid_bene_val_label)
+        Me.bus_bene_panel.Location = New System.Drawing.Point(6, 58)
+        Me.bus_bene_panel.Name = "bus_bene_panel"
+        Me.bus_bene_panel.Size = New System.Drawing.Size(963, 24)
+        Me.bus_bene_panel.TabIndex = 3
+        '
+        'Bedrid_yea_valTextBox1
+        '
+        Me.Bedrid_yea_valTextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BusbenetblBindingSource, "bedrid_yea_val", True))
+        Me.Bedrid_yea_valTextBox1.Location = New System.Drawing.Point(610, 2)
+        Me.Bedrid_yea_valTextBox1.Name = "Bedrid_yea_valTextBox1"
+        Me.Bedrid_yea_valTextBox1.Size = New System.Drawing.Size(100, 19)
+        Me.Bedrid_yea_valTextBox1.TabIndex = 0
+        '
+        'Bus_bene_fs_noTextBox1
+        '
+        Me.Bus_bene_fs_noTextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BusbenetblBindingSource, "bus_bene_fs_no", True))
+        Me.Bus_bene_fs_noTextBox1.Location = New System.Drawing.Point(60, 2)
+        Me.Bus_bene_fs_noTextBox1.Name = "Bus_bene_fs_noTextBox1"
+        Me.Bus_bene_fs_noTextBox1.Size = New System.Drawing.Size(100, 19)
+        Me.Bus_bene_fs_noTextBox1.TabIndex = 1
+        '
+        'Bedrid_bene_yearTextBox1
+        '
+        Me.Bedrid_bene_yearTextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BusbenetblBindingSource, "bedrid_bene_year", True))
+        Me.Bedrid_bene_yearTextBox1.Location = New System.Drawing.Point(720, 2)
+        Me.Bedrid_bene_yearTextBox1.Name = "Bedrid_bene_yearTextBox1"
+        Me.Bedrid_bene_yearTextBox1.Size = New System.Drawing.Size(100, 19)
+        Me.Bedrid_bene_yearTextBox1.TabIndex = 2
+        '
+        'Death_retire_50TextBox1
+        '
+        Me.Death_retire_50TextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BusbenetblBindingSource, "death_retire_50", True))
+        Me.Death_retire_50TextBox1.Location = New System.Drawing.Point(500, 2)
+        Me.Death_retire_50TextBox1.Name = "Death_retire_50TextBox1"
+        Me.Death_retire_50TextBox1.Size = New System.Drawing.Size(100, 19)
+        Me.Death_retire_50TextBox1.TabIndex = 3
+        '
+        'Death_retire_40TextBox1
+        '
+        Me.Death_retire_40TextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BusbenetblBindingSource, "death_retire_40", True))
+        Me.Death_retire_40TextBox1.Location = New System.Drawing.Point(390, 2)
+        Me.Death_retire_40TextBox1.Name = "Death_retire_40TextBox1"
+        Me.Death_retire_40TextBox1.Size = New System.Drawing.Size(100, 19)
+        Me.Death_retire_40TextBox1.TabIndex = 4
+        '
+        'Death_retire_30TextBox1
+        '
+        Me.Death_retire_30TextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BusbenetblBindingSource, "death_retire_30", True))
+        Me.Death_retire_30TextBox1.Location = New System.Drawing.Point(280, 2)
+        Me.Death_retire_30TextBox1.Name = "Death_retire_30TextBox1"
+        Me.Death_retire_30TextBox1.Size = New System.Drawing.Size(100, 19)
+        Me.Death_retire_30TextBox1.TabIndex = 5
+        '
+        'Death_retire_20TextBox1
+        '
+        Me.Death_retire_20TextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BusbenetblBindingSource, "death_retire_20", True))
+        Me.Death_retire_20TextBox1.Location = New System.Drawing.Point(170, 2)
+        Me.Death_retire_20TextBox1.Name = "Death_retire_20TextBox1"
+        Me.Death_retire_20TextBox1.Size = New System.Drawing.Size(100, 19)
+        Me.Death_retire_20TextBox1.TabIndex = 6
+        '
+        'Bedrid_bene_val_label
+        '
+        Me.Bedrid_bene_val_label.AutoSize = True
+        Me.Bedrid_bene_val_label.Location = New System.Drawing.Point(3, 6)
+        Me.Bedrid_bene_val_label.Name = "Bedrid_bene_val_label"
+        Me.Bedrid_bene_val_label.Size = New System.Drawing.Size(50, 12)
+        Me.Bedrid_bene_val_label.TabIndex = 7
+        Me.Bedrid_bene_val_label.Text = "本人"
+        '
+        'bus_bene_panel2
+        '
+        Me.bus_bene_panel2.Controls.Add(Me.Bedrid_yea_yearTextBox2)
+        Me.bus_bene_panel2.Controls.Add(Me.Death_retire_50TextBox2)
+        Me.bus_bene_panel2.Controls.Add(Me.Death_retire_40TextBox2)
+        Me.bus_bene_panel2.Controls.Add(Me.Death_retire_30TextBox2)
+        Me.bus_bene_panel2.Controls.Add(Me.Bedrid_yea_valTextBox2)
+        Me.bus_bene_panel2.Controls.Add(Me.Death_retire_20TextBox2)
+        Me.bus_bene_panel2.Controls.Add(Me.Bus_bene_fs_noTextBox2)
+        Me.bus_bene_panel2.Controls.Add(Me.Bedrid_bene_val_label2)
+        Me.bus_bene_panel2.Location = New System.Drawing.Point(6, 86)
+        Me.bus_bene_panel2.Name = "bus_bene_panel2"
+        Me.bus_bene_panel2.Size = New System.Drawing.Size(963, 24)
+        Me.bus_bene_panel2.TabIndex = 4
+        '
+        'Bedrid_yea_yearTextBox2
+        '
+        Me.Bedrid_yea_yearTextBox2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Busbenetbl1BindingSource, "bedrid_bene_year", True))
+        Me.Bedrid_yea_yearTextBox2.Location = New System.Drawing.Point(720, 2)
+        Me.Bedrid_yea_yearTextBox2.Name = "Bedrid_yea_yearTextBox2"
+        Me.Bedrid_yea_yearTextBox2.Size = New System.Drawing.Size(100, 19)
+        Me.Bedrid_yea_yearTextBox2.TabIndex = 0
+        '
+        'Death_retire_50TextBox2
+        '
+        Me.Death_retire_50TextBox2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Busbenetbl1BindingSource, "death_retire_50", True))
+        Me.Death_retire_50TextBox2.Location = New System.Drawing.Point(500, 2)
+        Me.Death_retire_50TextBox2.Name = "Death_retire_50TextBox2"
+        Me.Death_retire_50TextBox2.Size = New System.Drawing.Size(100, 19)
+        Me.Death_retire_50TextBox2.TabIndex = 1
+        '
+        'Death_retire_40TextBox2
+        '
+        Me.Death_retire_40TextBox2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Busbenetbl1BindingSource, "death_retire_40", True))
+        Me.Death_retire_40TextBox2.Location = New System.Drawing.Point(390, 2)
+        Me.Death_retire_40TextBox2.Name = "Death_retire_40TextBox2"
+        Me.Death_retire_40TextBox2.Size = New System.Drawing.Size(100, 19)
+        Me.Death_retire_40TextBox2.TabIndex = 2
+        '
+        'Death_retire_30TextBox2
+        '
+        Me.Death_retire_30TextBox2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Busbenetbl1BindingSource, "death_retire_30", True))
+        Me.Death_retire_30TextBox2.Location = New System.Drawing.Point(280, 2)
+        Me.Death_retire_30TextBox2.Name = "Death_retire_30TextBox2"
+        Me.Death_retire_30TextBox2.Size = New System.Drawing.Size(100, 19)
+        Me.Death_retire_30TextBox2.TabIndex = 3
+        '
+        'Bedrid_yea_valTextBox2
+        '
+        Me.Bedrid_yea_valTextBox2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Busbenetbl1BindingSource, "bedrid_yea_val", True))
+        Me.Bedrid_yea_valTextBox2.Location = New System.Drawing.Point(610, 2)
+        Me.Bedrid_yea_valTextBox2.Name = "Bedrid_yea_valTextBox2"
+        Me.Bedrid_yea_valTextBox2.Size = New System.Drawing.Size(100, 19)
+        Me.Bedrid_yea_valTextBox2.TabIndex = 4
+        '
+        'Death_retire_20TextBox2
+        '
+        Me.Death_retire_20TextBox2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Busbenetbl1BindingSource, "death_retire_20", True))
+        Me.Death_retire_20TextBox2.Location = New System.Drawing.Point(170, 2)
+        Me.Death_retire_20TextBox2.Name = "Death_retire_20TextBox2"
+        Me.Death_retire_20TextBox2.Size = New System.Drawing.Size(100, 19)
+        Me.Death_retire_20TextBox2.TabIndex = 5
+        '
+        'Bus_bene_fs_noTextBox2
+        '
+        Me.Bus_bene_fs_noTextBox2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Busbenetbl1BindingSource, "bus_bene_fs_no", True))
+        Me.Bus_bene_fs_noTextBox2.Location = New System.Drawing.Point(60, 2)
+        Me.Bus_bene_fs_noTextBox2.Name = "Bus_bene_fs_noTextBox2"
+        Me.Bus_bene_fs_noTextBox2.Size = New System.Drawing.Size(100, 19)
+        Me.Bus_bene_fs_noTextBox2.TabIndex = 6
+        '
+        'Bedrid_bene_val_label2
+        '
+        Me.Bedrid_bene_val_label2.AutoSize = True
+        Me.Bedrid_bene_val_label2.Location = New System.Drawing.Point(3, 6)
+        Me.Bedrid_bene_val_label2.Name = "Bedrid_bene_val_label2"
+        Me.Bedrid_bene_val_label2.Size = New System.Drawing.Size(50, 12)
+        Me.Bedrid_bene_val_label2.TabIndex = 7
+        Me.Bedrid_bene_val_label2.Text = "配偶者"
+        '
+        'eme_loan_group
+        '
+        Me.eme_loan_group.Controls.Add(Me.eme_loan_chk)
+        Me.eme_loan_group.Controls.Add(Me.eme_loan_text)
+        Me.eme_loan_group.Controls.Add(Me.eme_loan_datalist)
+        Me.eme_loan_group.Location = New System.Drawing.Point(3, 456)
+        Me.eme_loan_group.Name = "eme_loan_group"
+        Me.eme_loan_group.Size = New System.Drawing.Size(975, 181)
+        Me.eme_loan_group.TabIndex = 3
+        Me.eme_loan_group.TabStop = False
+        Me.eme_loan_group.Text = " 住宅ローン以外のローン "
+        '
+        'eme_loan_chk
+        '
+        Me.eme_loan_chk.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Fampattblf1BindingSource, "eme_loan_chk", True))
+        Me.eme_loan_chk.AutoSize = True
+        Me.eme_loan_chk.Location = New System.Drawing.Point(6, 20)
+        Me.eme_loan_chk.Name = "eme_loan_chk"
+        Me.eme_loan_chk.Size = New System.Drawing.Size(65, 16)
+        Me.eme_loan_chk.TabIndex = 0
+        Me.eme_loan_chk.Text = "該当なし"
+        Me.eme_loan_chk.UseVisualStyleBackColor = True
+        '
+        'eme_loan_text
+        '
+        Me.eme_loan_text.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Fampattblf1BindingSource, "eme_loan_all", True))
+        Me.eme_loan_text.Location = New System.Drawing.Point(77, 18)
+        Me.eme_loan_text.Name = "eme_loan_text"
+        Me.eme_loan_text.ReadOnly = True
+        Me.eme_loan_text.Size = New System.Drawing.Size(90, 19)
+        Me.eme_loan_text.TabIndex = 1
+        '
+        'eme_loan_datalist
+        '
+        Me.eme_loan_datalist.AllowUserToResizeRows = False
+        Me.eme_loan_datalist.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.eme_loan_datalist.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.emeloan_mno_colum, Me.emeloan_nominee_colum, Me.emeloan_originalloan_colum, Me.emeloan_lender_colum, Me.repayment_mno, Me.emeloan_borrowrate_colum, Me.emeloan_repaystart_colum, Me.emeloan_repayend_colum, Me.emeloan_annualpay_colum, Me.emeloan_selshouldselmno_colum, Me.emeloan_sposhouldselmno_colum, Me.emeloan_selincapselmno_colum, Me.emeloan_spoincapselmno_colum, Me.IdDataGridViewTextBoxColumn20, Me.emeloan_family_no_colum, Me.emeloan_fami_pat_no_colum, Me.EmeloannoDataGridViewTextBoxColumn})
+        Me.eme_loan_datalist.DataSource = Me.EmeloantblBindingSource
+        Me.eme_loan_datalist.Location = New System.Drawing.Point(6, 41)
+        Me.eme_loan_datalist.Name = "eme_loan_datalist"
+        Me.eme_loan_datalist.RowTemplate.Height = 21
+        Me.eme_loan_datalist.Size = New System.Drawing.Size(963, 130)
+        Me.eme_loan_datalist.TabIndex = 2
+        '
+        'emeloan_mno_colum
+        '
+        Me.emeloan_mno_colum.DataPropertyName = "loan_mno"
+        Me.emeloan_mno_colum.HeaderText = "ローン種類"
+        Me.emeloan_mno_colum.Name = "emeloan_mno_colum"
+        Me.emeloan_mno_colum.Width = 78
+        '
+        'emeloan_nominee_colum
+        '
+        Me.emeloan_nominee_colum.DataPropertyName = "nominee"
+        Me.emeloan_nominee_colum.HeaderText = "名義"
+        Me.emeloan_nominee_colum.Name = "emeloan_nominee_colum"
+        Me.emeloan_nominee_colum.Width = 60
+        '
+        'emeloan_originalloan_colum
+        '
+        Me.emeloan_originalloan_colum.DataPropertyName = "original_loan"
+        Me.emeloan_originalloan_colum.HeaderText = "借入額"
+        Me.emeloan_originalloan_colum.Name = "emeloan_originalloan_colum"
+        Me.emeloan_originalloan_colum.Width = 60
+        '
+        'emeloan_lender_colum
+        '
+        Me.emeloan_lender_colum.DataPropertyName = "lender"
+        Me.emeloan_lender_colum.HeaderText = "借入先"
+        Me.emeloan_lender_colum.Name = "emeloan_lender_colum"
+        Me.emeloan_lender_colum.Width = 60
+        '
+        'repayment_mno
+        '
+        Me.repayment_mno.DataSource = Me.RepaymentmstBindingSource
+        Me.repayment_mno.DataPropertyName = "repayment_mno"
+        Me.repayment_mno.DisplayMember = "repayment"
+        Me.repayment_mno.HeaderText = "返済方法"
+        Me.repayment_mno.Name = "repayment_mno"
+        Me.repayment_mno.ValueMember = "repayment"
+        Me.repayment_mno.Width = 66
+        '
+        'emeloan_borrowrate_colum
+        '
+        Me.emeloan_borrowrate_colum.DataPropertyName = "borrow_rate"
+        Me.emeloan_borrowrate_colum.HeaderText = "金利"
+        Me.emeloan_borrowrate_colum.Name = "emeloan_borrowrate_colum"
+        Me.emeloan_borrowrate_colum.Width = 60
+        '
+        'emeloan_repaystart_colum
+        '
+        Me.emeloan_repaystart_colum.DataPropertyName = "repay_start"
+        Me.emeloan_repaystart_colum.HeaderText = "返済開始"
+        Me.emeloan_repaystart_colum.Name = "emeloan_repaystart_colum"
+        Me.emeloan_repaystart_colum.Width = 66
+        '
+        'emeloan_repayend_colum
+        '
+        Me.emeloan_repayend_colum.DataPropertyName = "repay_end"
+        Me.emeloan_repayend_colum.HeaderText = "返済終了"
+        Me.emeloan_repayend_colum.Name = "emeloan_repayend_colum"
+        Me.emeloan_repayend_colum.Width = 66
+        '
+        'emeloan_annualpay_colum
+        '
+        Me.emeloan_annualpay_colum.DataPropertyName = "annual_pay"
+        Me.emeloan_annualpay_colum.HeaderText = "年間返済額"
+        Me.emeloan_annualpay_colum.Name = "emeloan_annualpay_colum"
+        Me.emeloan_annualpay_colum.Width = 78
+        '
+        'emeloan_selshouldselmno_colum
+        '
+        Me.emeloan_selshouldselmno_colum.DataSource = Me.IfselmstBindingSource
+        Me.emeloan_selshouldselmno_colum.DataPropertyName = "sel_should_sel_mno"
+        Me.emeloan_selshouldselmno_colum.DisplayMember = "if_sel_name"
+        Me.emeloan_selshouldselmno_colum.HeaderText = "本万が一"
+        Me.emeloan_selshouldselmno_colum.Name = "emeloan_selshouldselmno_colum"
+        Me.emeloan_selshouldselmno_colum.ValueMember = "if_sel_name"
+        Me.emeloan_selshouldselmno_colum.Width = 66
+        '
         'emeloan_sposhouldselmno_colum
         '
         Me.emeloan_sposhouldselmno_colum.DataSource = Me.IfselmstBindingSource
