@@ -3,7 +3,7 @@ Partial Class Form1
 
     'メニューの ToolStripMenuItem を載せるメニュー
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
-    'Form1 のコードが使い、どの部品にも宣言の無いコントロール（予算と企業手当ての見出しを含む）
+    'Form1 のコードが使い、どの部品にも宣言の無いコントロール（予算と企業手当ての見出し、グリッドの列を含む）
     Friend WithEvents master_btn As System.Windows.Forms.Button
     Friend WithEvents cash_flow_btn As System.Windows.Forms.Button
     Friend WithEvents saving_graph_btn As System.Windows.Forms.Button
@@ -90,4 +90,84 @@ Partial Class Form1
     Friend WithEvents Bedrid_yea_val_label As System.Windows.Forms.Label
     Friend WithEvents Bedrid_bene_year_label As System.Windows.Forms.Label
     Friend WithEvents Fin_asset_tbl1TableAdapter As MONEY_BALANCE_PLANNING.moneyDataSetTableAdapters.fin_asset_tbl1TableAdapter
+    Friend WithEvents asset_mno_colum As System.Windows.Forms.DataGridViewComboBoxColumn
+    Friend WithEvents asset_product_name_colum As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents asset_nominee_colum As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents asset_buy_year_colum As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents loan_mno_colum As System.Windows.Forms.DataGridViewComboBoxColumn
+    Friend WithEvents loan_nominee_colum As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents loan_originalloan_colum As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents loan_lender_colum As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents loan_repaymentmno_colum As System.Windows.Forms.DataGridViewComboBoxColumn
+    Friend WithEvents loan_borrowrate_colum As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents loan_repaystart_colum As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents loan_repayend_colum As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents loan_annualpay_colum As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents socins_fsno_colum As System.Windows.Forms.DataGridViewComboBoxColumn
+    Friend WithEvents socins_socinsval_colum As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents socins_growthrate_colum As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents socins_startage_colum As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents socins_endage_colum As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents socins_family_no_colum As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents socins_fami_pat_no_colum As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents tax_fsno_colum As System.Windows.Forms.DataGridViewComboBoxColumn
+    Friend WithEvents tax_taxval_colum As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents tax_growthrate_colum As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents tax_startage_colum As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents tax_endage_colum As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents tax_family_no_colum As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents tax_fami_pat_no_colum As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents emesocins_fsno_colum As System.Windows.Forms.DataGridViewComboBoxColumn
+    Friend WithEvents emesocins_socinsval_colum As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents emesocins_growthrate_colum As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents emesocins_startage_colum As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents emesocins_endage_colum As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents emesocins_selshouldselmno_colum As System.Windows.Forms.DataGridViewComboBoxColumn
+    Friend WithEvents emesocins_sposhouldselmno_colum As System.Windows.Forms.DataGridViewComboBoxColumn
+    Friend WithEvents emesocins_selincapselmno_colum As System.Windows.Forms.DataGridViewComboBoxColumn
+    Friend WithEvents emesocins_spoincapselmno_colum As System.Windows.Forms.DataGridViewComboBoxColumn
+    Friend WithEvents emesocins_family_no_colum As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents emesocins_fami_pat_no_colum As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents emetax_fsno_colum As System.Windows.Forms.DataGridViewComboBoxColumn
+    Friend WithEvents emetax_taxval_colum As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents emetax_growthrate_colum As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents emetax_startage_colum As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents emetax_endage_colum As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents emetax_selshouldselmno_colum As System.Windows.Forms.DataGridViewComboBoxColumn
+    Friend WithEvents emetax_sposhouldselmno_colum As System.Windows.Forms.DataGridViewComboBoxColumn
+    Friend WithEvents emetax_selincapselmno_colum As System.Windows.Forms.DataGridViewComboBoxColumn
+    Friend WithEvents emetax_spoincapselmno_colum As System.Windows.Forms.DataGridViewComboBoxColumn
+    Friend WithEvents emetax_family_no_colum As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents emetax_fami_pat_no_colum As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents eme_anoincome_family_no_colum As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents eme_anoincome_fami_pat_no_colum As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents HctypemnoDataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents AllexpensesDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents HctypemnoDataGridViewTextBoxColumn2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents AllexpensesDataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents HctypemnoDataGridViewTextBoxColumn3 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents AllexpensesDataGridViewTextBoxColumn2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents IdDataGridViewTextBoxColumn4 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents IdDataGridViewTextBoxColumn5 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents IdDataGridViewTextBoxColumn10 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ReinterdnoDataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents EndageDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TmpimcomenoDataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents EndageDataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents AllvalDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents HctypemnoDataGridViewTextBoxColumn4 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents AllexpensesDataGridViewTextBoxColumn3 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents IdDataGridViewTextBoxColumn23 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents AnoimcomenoDataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents EramnoDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents IdDataGridViewTextBoxColumn24 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents SocinsnoDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents IdDataGridViewTextBoxColumn42 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TaxnoDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents IdDataGridViewTextBoxColumn47 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents SocinsnoDataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents IdDataGridViewTextBoxColumn48 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TaxnoDataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents FutureincnoDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents FuturepaynoDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
 End Class

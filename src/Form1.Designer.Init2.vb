@@ -829,7 +829,7 @@ Partial Class Form1
         '
         Me.tmp_income_datalist.AllowUserToResizeRows = False
         Me.tmp_income_datalist.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.tmp_income_datalist.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.tmpincome_mno_colum, Me.tmpincome_fsno_colum, Me.tmpincome_startage_colum, Me.tmpincome_dispincome_colum, Me.tmpincome_memo_colum, Me.IdDataGridViewTextBoxColumn7, Me.tmpincome_family_no_colum, Me.tmpincome_fami_pat_no_colum, Me.TmpimcomenoDataGridViewTextBoxColumn})
+        Me.tmp_income_datalist.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.tmpincome_mno_colum, Me.tmpincome_fsno_colum, Me.tmpincome_startage_colum, Me.tmpincome_dispincome_colum, Me.tmpincome_memo_colum, Me.IdDataGridViewTextBoxColumn7, Me.tmpincome_family_no_colum, Me.tmpincome_fami_pat_no_colum, Me.TmpimcomenoDataGridViewTextBoxColumn, Me.EndageDataGridViewTextBoxColumn})
         Me.tmp_income_datalist.DataSource = Me.TmpimcometblBindingSource
         Me.tmp_income_datalist.Location = New System.Drawing.Point(6, 38)
         Me.tmp_income_datalist.Name = "tmp_income_datalist"
@@ -905,6 +905,13 @@ Partial Class Form1
         Me.TmpimcomenoDataGridViewTextBoxColumn.HeaderText = "tmp_imcome_no"
         Me.TmpimcomenoDataGridViewTextBoxColumn.Name = "TmpimcomenoDataGridViewTextBoxColumn"
         Me.TmpimcomenoDataGridViewTextBoxColumn.Visible = False
+        '
+        'EndageDataGridViewTextBoxColumn
+        '
+        Me.EndageDataGridViewTextBoxColumn.DataPropertyName = "end_age"
+        Me.EndageDataGridViewTextBoxColumn.HeaderText = "終了年齢"
+        Me.EndageDataGridViewTextBoxColumn.Name = "EndageDataGridViewTextBoxColumn"
+        Me.EndageDataGridViewTextBoxColumn.Visible = False
         '
         'tmp_income_all_panel
         '
@@ -1015,7 +1022,7 @@ Partial Class Form1
         '
         Me.ano_income_datalist.AllowUserToResizeRows = False
         Me.ano_income_datalist.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.ano_income_datalist.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.anoincome_name_colum, Me.anoincome_fsno_colum, Me.anoincome_startage_colum, Me.anoincome_dispincome_colum, Me.anoincome_endage_colum, Me.anoincome_memo_colum, Me.anoincome_fami_pat_no_colum, Me.IdDataGridViewTextBoxColumn6, Me.anoincome_family_no_colum, Me.AnoimcomenoDataGridViewTextBoxColumn})
+        Me.ano_income_datalist.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.anoincome_name_colum, Me.anoincome_fsno_colum, Me.anoincome_startage_colum, Me.anoincome_dispincome_colum, Me.anoincome_endage_colum, Me.anoincome_memo_colum, Me.anoincome_fam_pat_no_colum, Me.IdDataGridViewTextBoxColumn6, Me.anoincome_family_no_colum, Me.AnoimcomenoDataGridViewTextBoxColumn})
         Me.ano_income_datalist.DataSource = Me.AnoimcometblBindingSource
         Me.ano_income_datalist.Location = New System.Drawing.Point(6, 38)
         Me.ano_income_datalist.Name = "ano_income_datalist"
@@ -1026,7 +1033,7 @@ Partial Class Form1
         'anoincome_name_colum
         '
         Me.anoincome_name_colum.DataPropertyName = "ano_imcome_name"
-        Me.anoincome_name_colum.HeaderText = "名称"
+        Me.anoincome_name_colum.HeaderText = "収入名"
         Me.anoincome_name_colum.Name = "anoincome_name_colum"
         Me.anoincome_name_colum.Width = 60
         '
@@ -1068,12 +1075,12 @@ Partial Class Form1
         Me.anoincome_memo_colum.Name = "anoincome_memo_colum"
         Me.anoincome_memo_colum.Width = 60
         '
-        'anoincome_fami_pat_no_colum
+        'anoincome_fam_pat_no_colum
         '
-        Me.anoincome_fami_pat_no_colum.DataPropertyName = "fami_pat_no"
-        Me.anoincome_fami_pat_no_colum.HeaderText = "fami_pat_no"
-        Me.anoincome_fami_pat_no_colum.Name = "anoincome_fami_pat_no_colum"
-        Me.anoincome_fami_pat_no_colum.Visible = False
+        Me.anoincome_fam_pat_no_colum.DataPropertyName = "fami_pat_no"
+        Me.anoincome_fam_pat_no_colum.HeaderText = "fami_pat_no"
+        Me.anoincome_fam_pat_no_colum.Name = "anoincome_fam_pat_no_colum"
+        Me.anoincome_fam_pat_no_colum.Visible = False
         '
         'IdDataGridViewTextBoxColumn6
         '
@@ -1205,12 +1212,79 @@ Partial Class Form1
         '
         Me.soc_ins_datalist.AllowUserToResizeRows = False
         Me.soc_ins_datalist.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.soc_ins_datalist.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.socins_fsno_colum, Me.socins_socinsval_colum, Me.socins_growthrate_colum, Me.socins_startage_colum, Me.socins_endage_colum, Me.socins_family_no_colum, Me.socins_fami_pat_no_colum, Me.IdDataGridViewTextBoxColumn24, Me.SocinsnoDataGridViewTextBoxColumn})
         Me.soc_ins_datalist.DataSource = Me.SocinstblBindingSource
         Me.soc_ins_datalist.Location = New System.Drawing.Point(6, 38)
         Me.soc_ins_datalist.Name = "soc_ins_datalist"
         Me.soc_ins_datalist.RowTemplate.Height = 21
         Me.soc_ins_datalist.Size = New System.Drawing.Size(951, 130)
         Me.soc_ins_datalist.TabIndex = 1
+        '
+        'socins_fsno_colum
+        '
+        Me.socins_fsno_colum.DataSource = Me.FamstrutblBindingSource
+        Me.socins_fsno_colum.DataPropertyName = "soc_ins_fs_no"
+        Me.socins_fsno_colum.DisplayMember = "fam_name"
+        Me.socins_fsno_colum.HeaderText = "対象者"
+        Me.socins_fsno_colum.Name = "socins_fsno_colum"
+        Me.socins_fsno_colum.ValueMember = "fam_name"
+        Me.socins_fsno_colum.Width = 60
+        '
+        'socins_socinsval_colum
+        '
+        Me.socins_socinsval_colum.DataPropertyName = "soc_ins_val"
+        Me.socins_socinsval_colum.HeaderText = "社会保険料"
+        Me.socins_socinsval_colum.Name = "socins_socinsval_colum"
+        Me.socins_socinsval_colum.Width = 78
+        '
+        'socins_growthrate_colum
+        '
+        Me.socins_growthrate_colum.DataPropertyName = "growth_rate"
+        Me.socins_growthrate_colum.HeaderText = "上昇率"
+        Me.socins_growthrate_colum.Name = "socins_growthrate_colum"
+        Me.socins_growthrate_colum.Width = 60
+        '
+        'socins_startage_colum
+        '
+        Me.socins_startage_colum.DataPropertyName = "start_age"
+        Me.socins_startage_colum.HeaderText = "開始年齢"
+        Me.socins_startage_colum.Name = "socins_startage_colum"
+        Me.socins_startage_colum.Width = 66
+        '
+        'socins_endage_colum
+        '
+        Me.socins_endage_colum.DataPropertyName = "end_age"
+        Me.socins_endage_colum.HeaderText = "終了年齢"
+        Me.socins_endage_colum.Name = "socins_endage_colum"
+        Me.socins_endage_colum.Width = 66
+        '
+        'socins_family_no_colum
+        '
+        Me.socins_family_no_colum.DataPropertyName = "family_no"
+        Me.socins_family_no_colum.HeaderText = "family_no"
+        Me.socins_family_no_colum.Name = "socins_family_no_colum"
+        Me.socins_family_no_colum.Visible = False
+        '
+        'socins_fami_pat_no_colum
+        '
+        Me.socins_fami_pat_no_colum.DataPropertyName = "fami_pat_no"
+        Me.socins_fami_pat_no_colum.HeaderText = "fami_pat_no"
+        Me.socins_fami_pat_no_colum.Name = "socins_fami_pat_no_colum"
+        Me.socins_fami_pat_no_colum.Visible = False
+        '
+        'IdDataGridViewTextBoxColumn24
+        '
+        Me.IdDataGridViewTextBoxColumn24.DataPropertyName = "id"
+        Me.IdDataGridViewTextBoxColumn24.HeaderText = "id"
+        Me.IdDataGridViewTextBoxColumn24.Name = "IdDataGridViewTextBoxColumn24"
+        Me.IdDataGridViewTextBoxColumn24.Visible = False
+        '
+        'SocinsnoDataGridViewTextBoxColumn
+        '
+        Me.SocinsnoDataGridViewTextBoxColumn.DataPropertyName = "soc_ins_no"
+        Me.SocinsnoDataGridViewTextBoxColumn.HeaderText = "soc_ins_no"
+        Me.SocinsnoDataGridViewTextBoxColumn.Name = "SocinsnoDataGridViewTextBoxColumn"
+        Me.SocinsnoDataGridViewTextBoxColumn.Visible = False
         '
         'soc_ins_all_panel
         '
@@ -1314,12 +1388,79 @@ Partial Class Form1
         '
         Me.tax_datalist.AllowUserToResizeRows = False
         Me.tax_datalist.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.tax_datalist.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.tax_fsno_colum, Me.tax_taxval_colum, Me.tax_growthrate_colum, Me.tax_startage_colum, Me.tax_endage_colum, Me.tax_family_no_colum, Me.tax_fami_pat_no_colum, Me.IdDataGridViewTextBoxColumn42, Me.TaxnoDataGridViewTextBoxColumn})
         Me.tax_datalist.DataSource = Me.TaxtblBindingSource
         Me.tax_datalist.Location = New System.Drawing.Point(6, 38)
         Me.tax_datalist.Name = "tax_datalist"
         Me.tax_datalist.RowTemplate.Height = 21
         Me.tax_datalist.Size = New System.Drawing.Size(951, 130)
         Me.tax_datalist.TabIndex = 1
+        '
+        'tax_fsno_colum
+        '
+        Me.tax_fsno_colum.DataSource = Me.FamstrutblBindingSource
+        Me.tax_fsno_colum.DataPropertyName = "tax_fs_no"
+        Me.tax_fsno_colum.DisplayMember = "fam_name"
+        Me.tax_fsno_colum.HeaderText = "対象者"
+        Me.tax_fsno_colum.Name = "tax_fsno_colum"
+        Me.tax_fsno_colum.ValueMember = "fam_name"
+        Me.tax_fsno_colum.Width = 60
+        '
+        'tax_taxval_colum
+        '
+        Me.tax_taxval_colum.DataPropertyName = "tax_val"
+        Me.tax_taxval_colum.HeaderText = "税金"
+        Me.tax_taxval_colum.Name = "tax_taxval_colum"
+        Me.tax_taxval_colum.Width = 60
+        '
+        'tax_growthrate_colum
+        '
+        Me.tax_growthrate_colum.DataPropertyName = "growth_rate"
+        Me.tax_growthrate_colum.HeaderText = "上昇率"
+        Me.tax_growthrate_colum.Name = "tax_growthrate_colum"
+        Me.tax_growthrate_colum.Width = 60
+        '
+        'tax_startage_colum
+        '
+        Me.tax_startage_colum.DataPropertyName = "start_age"
+        Me.tax_startage_colum.HeaderText = "開始年齢"
+        Me.tax_startage_colum.Name = "tax_startage_colum"
+        Me.tax_startage_colum.Width = 66
+        '
+        'tax_endage_colum
+        '
+        Me.tax_endage_colum.DataPropertyName = "end_age"
+        Me.tax_endage_colum.HeaderText = "終了年齢"
+        Me.tax_endage_colum.Name = "tax_endage_colum"
+        Me.tax_endage_colum.Width = 66
+        '
+        'tax_family_no_colum
+        '
+        Me.tax_family_no_colum.DataPropertyName = "family_no"
+        Me.tax_family_no_colum.HeaderText = "family_no"
+        Me.tax_family_no_colum.Name = "tax_family_no_colum"
+        Me.tax_family_no_colum.Visible = False
+        '
+        'tax_fami_pat_no_colum
+        '
+        Me.tax_fami_pat_no_colum.DataPropertyName = "fami_pat_no"
+        Me.tax_fami_pat_no_colum.HeaderText = "fami_pat_no"
+        Me.tax_fami_pat_no_colum.Name = "tax_fami_pat_no_colum"
+        Me.tax_fami_pat_no_colum.Visible = False
+        '
+        'IdDataGridViewTextBoxColumn42
+        '
+        Me.IdDataGridViewTextBoxColumn42.DataPropertyName = "id"
+        Me.IdDataGridViewTextBoxColumn42.HeaderText = "id"
+        Me.IdDataGridViewTextBoxColumn42.Name = "IdDataGridViewTextBoxColumn42"
+        Me.IdDataGridViewTextBoxColumn42.Visible = False
+        '
+        'TaxnoDataGridViewTextBoxColumn
+        '
+        Me.TaxnoDataGridViewTextBoxColumn.DataPropertyName = "tax_no"
+        Me.TaxnoDataGridViewTextBoxColumn.HeaderText = "tax_no"
+        Me.TaxnoDataGridViewTextBoxColumn.Name = "TaxnoDataGridViewTextBoxColumn"
+        Me.TaxnoDataGridViewTextBoxColumn.Visible = False
         '
         'tax_all_panel
         '
@@ -2015,7 +2156,7 @@ Partial Class Form1
         '
         Me.house_datalist.AllowUserToResizeRows = False
         Me.house_datalist.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.house_datalist.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.house_hctypemno_colum, Me.house_houseval_colum, Me.house_houseallval_colum, Me.house_realestateno_colum, Me.house_hhitemmno_colum, Me.house_scheyear_colum, Me.house_scheloc_colum, Me.house_buildtypemno1_colum, Me.house_buildtypemno2_colum, Me.house_scheval_colum, Me.house_downpayment_colum, Me.house_houserepmno_colum, Me.house_payyear_colum, Me.house_interestrate_colum, Me.house_whoaid_colum, Me.house_aidval_colum, Me.house_propertytax_colum, Me.house_parkingfees_colum, Me.house_commonexpenses_colum, Me.house_insurance_colum, Me.houyc_all_value_colum, Me.IdDataGridViewTextBoxColumn15, Me.house_family_no_colum, Me.house_fami_pat_no_colum, Me.HousenoDataGridViewTextBoxColumn})
+        Me.house_datalist.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.house_hctypemno_colum, Me.house_houseval_colum, Me.house_houseallval_colum, Me.house_realestateno_colum, Me.house_hhitemmno_colum, Me.house_scheyear_colum, Me.house_scheloc_colum, Me.house_buildtypemno1_colum, Me.house_buildtypemno2_colum, Me.house_scheval_colum, Me.house_downpayment_colum, Me.house_houserepmno_colum, Me.house_payyear_colum, Me.house_interestrate_colum, Me.house_whoaid_colum, Me.house_aidval_colum, Me.house_propertytax_colum, Me.house_parkingfees_colum, Me.house_commonexpenses_colum, Me.house_insurance_colum, Me.houyc_all_value_colum, Me.IdDataGridViewTextBoxColumn15, Me.house_family_no_colum, Me.house_fami_pat_no_colum, Me.HousenoDataGridViewTextBoxColumn, Me.AllvalDataGridViewTextBoxColumn})
         Me.house_datalist.DataSource = Me.HousetblBindingSource
         Me.house_datalist.Location = New System.Drawing.Point(6, 48)
         Me.house_datalist.Name = "house_datalist"
@@ -2028,10 +2169,10 @@ Partial Class Form1
         Me.house_hctypemno_colum.DataSource = Me.HctypemstBindingSource
         Me.house_hctypemno_colum.DataPropertyName = "hc_type_mno"
         Me.house_hctypemno_colum.DisplayMember = "hc_type"
-        Me.house_hctypemno_colum.HeaderText = "住居"
+        Me.house_hctypemno_colum.HeaderText = "住居形態"
         Me.house_hctypemno_colum.Name = "house_hctypemno_colum"
         Me.house_hctypemno_colum.ValueMember = "hc_type"
-        Me.house_hctypemno_colum.Width = 60
+        Me.house_hctypemno_colum.Width = 66
         '
         'house_houseval_colum
         '
@@ -2043,9 +2184,9 @@ Partial Class Form1
         'house_houseallval_colum
         '
         Me.house_houseallval_colum.DataPropertyName = "house_all_val"
-        Me.house_houseallval_colum.HeaderText = "合計"
+        Me.house_houseallval_colum.HeaderText = "住宅費合計"
         Me.house_houseallval_colum.Name = "house_houseallval_colum"
-        Me.house_houseallval_colum.Width = 60
+        Me.house_houseallval_colum.Width = 78
         '
         'house_realestateno_colum
         '
@@ -2083,17 +2224,17 @@ Partial Class Form1
         Me.house_buildtypemno1_colum.DataSource = Me.Buildtypemst1BindingSource
         Me.house_buildtypemno1_colum.DataPropertyName = "build_type_mno1"
         Me.house_buildtypemno1_colum.DisplayMember = "build_type_name1"
-        Me.house_buildtypemno1_colum.HeaderText = "建物種類"
+        Me.house_buildtypemno1_colum.HeaderText = "建物種類１"
         Me.house_buildtypemno1_colum.Name = "house_buildtypemno1_colum"
         Me.house_buildtypemno1_colum.ValueMember = "build_type_name1"
-        Me.house_buildtypemno1_colum.Width = 66
+        Me.house_buildtypemno1_colum.Width = 78
         '
         'house_buildtypemno2_colum
         '
         Me.house_buildtypemno2_colum.DataSource = Me.Buildtypemst2BindingSource
         Me.house_buildtypemno2_colum.DataPropertyName = "build_type_mno2"
         Me.house_buildtypemno2_colum.DisplayMember = "build_type_name2"
-        Me.house_buildtypemno2_colum.HeaderText = "新築・中古"
+        Me.house_buildtypemno2_colum.HeaderText = "建物種類２"
         Me.house_buildtypemno2_colum.Name = "house_buildtypemno2_colum"
         Me.house_buildtypemno2_colum.ValueMember = "build_type_name2"
         Me.house_buildtypemno2_colum.Width = 78
@@ -2101,9 +2242,9 @@ Partial Class Form1
         'house_scheval_colum
         '
         Me.house_scheval_colum.DataPropertyName = "sche_val"
-        Me.house_scheval_colum.HeaderText = "予定額"
+        Me.house_scheval_colum.HeaderText = "予定価格"
         Me.house_scheval_colum.Name = "house_scheval_colum"
-        Me.house_scheval_colum.Width = 60
+        Me.house_scheval_colum.Width = 66
         '
         'house_downpayment_colum
         '
@@ -2181,9 +2322,9 @@ Partial Class Form1
         'houyc_all_value_colum
         '
         Me.houyc_all_value_colum.DataPropertyName = "all_expenses"
-        Me.houyc_all_value_colum.HeaderText = "all_expenses"
+        Me.houyc_all_value_colum.HeaderText = "総額"
         Me.houyc_all_value_colum.Name = "houyc_all_value_colum"
-        Me.houyc_all_value_colum.Width = 90
+        Me.houyc_all_value_colum.Width = 60
         '
         'IdDataGridViewTextBoxColumn15
         '
@@ -2212,6 +2353,13 @@ Partial Class Form1
         Me.HousenoDataGridViewTextBoxColumn.HeaderText = "house_no"
         Me.HousenoDataGridViewTextBoxColumn.Name = "HousenoDataGridViewTextBoxColumn"
         Me.HousenoDataGridViewTextBoxColumn.Visible = False
+        '
+        'AllvalDataGridViewTextBoxColumn
+        '
+        Me.AllvalDataGridViewTextBoxColumn.DataPropertyName = "all_val"
+        Me.AllvalDataGridViewTextBoxColumn.HeaderText = "総額"
+        Me.AllvalDataGridViewTextBoxColumn.Name = "AllvalDataGridViewTextBoxColumn"
+        Me.AllvalDataGridViewTextBoxColumn.Visible = False
         '
         'house_all_panel
         '
@@ -2296,44 +2444,44 @@ Partial Class Form1
         'durablegoods_mno_colum
         '
         Me.durablegoods_mno_colum.DataPropertyName = "durable_goods_name"
-        Me.durablegoods_mno_colum.HeaderText = "品目"
+        Me.durablegoods_mno_colum.HeaderText = "項目"
         Me.durablegoods_mno_colum.Name = "durablegoods_mno_colum"
         Me.durablegoods_mno_colum.Width = 60
         '
         'durablegoods_buyschetime_colum
         '
         Me.durablegoods_buyschetime_colum.DataPropertyName = "buy_sche_time"
-        Me.durablegoods_buyschetime_colum.HeaderText = "購入予定"
+        Me.durablegoods_buyschetime_colum.HeaderText = "購入予定年次"
         Me.durablegoods_buyschetime_colum.Name = "durablegoods_buyschetime_colum"
-        Me.durablegoods_buyschetime_colum.Width = 66
+        Me.durablegoods_buyschetime_colum.Width = 90
         '
         'durablegoods_buybudget_colum
         '
         Me.durablegoods_buybudget_colum.DataPropertyName = "buy_budget"
-        Me.durablegoods_buybudget_colum.HeaderText = "予算"
+        Me.durablegoods_buybudget_colum.HeaderText = "予算額"
         Me.durablegoods_buybudget_colum.Name = "durablegoods_buybudget_colum"
         Me.durablegoods_buybudget_colum.Width = 60
         '
         'durablegoods_constiming_colum
         '
         Me.durablegoods_constiming_colum.DataPropertyName = "cons_timing"
-        Me.durablegoods_constiming_colum.HeaderText = "買替周期"
+        Me.durablegoods_constiming_colum.HeaderText = "購入時期"
         Me.durablegoods_constiming_colum.Name = "durablegoods_constiming_colum"
         Me.durablegoods_constiming_colum.Width = 66
         '
         'durablegoods_consendage_colum
         '
         Me.durablegoods_consendage_colum.DataPropertyName = "cons_endage"
-        Me.durablegoods_consendage_colum.HeaderText = "終了年齢"
+        Me.durablegoods_consendage_colum.HeaderText = "継続終了年齢"
         Me.durablegoods_consendage_colum.Name = "durablegoods_consendage_colum"
-        Me.durablegoods_consendage_colum.Width = 66
+        Me.durablegoods_consendage_colum.Width = 90
         '
         'durablegoods_allvalue_colum
         '
         Me.durablegoods_allvalue_colum.DataPropertyName = "buy_val"
-        Me.durablegoods_allvalue_colum.HeaderText = "合計"
+        Me.durablegoods_allvalue_colum.HeaderText = "購入予算計"
         Me.durablegoods_allvalue_colum.Name = "durablegoods_allvalue_colum"
-        Me.durablegoods_allvalue_colum.Width = 60
+        Me.durablegoods_allvalue_colum.Width = 78
         '
         'IdDataGridViewTextBoxColumn14
         '
@@ -2446,44 +2594,44 @@ Partial Class Form1
         'leisure_name_colum
         '
         Me.leisure_name_colum.DataPropertyName = "leisure_name"
-        Me.leisure_name_colum.HeaderText = "項目"
+        Me.leisure_name_colum.HeaderText = "レジャー資金"
         Me.leisure_name_colum.Name = "leisure_name_colum"
-        Me.leisure_name_colum.Width = 60
+        Me.leisure_name_colum.Width = 90
         '
         'leisure_buyschetime_colum
         '
         Me.leisure_buyschetime_colum.DataPropertyName = "buy_sche_time"
-        Me.leisure_buyschetime_colum.HeaderText = "購入予定"
+        Me.leisure_buyschetime_colum.HeaderText = "購入予定年次"
         Me.leisure_buyschetime_colum.Name = "leisure_buyschetime_colum"
-        Me.leisure_buyschetime_colum.Width = 66
+        Me.leisure_buyschetime_colum.Width = 90
         '
         'leisure_buybudget_colum
         '
         Me.leisure_buybudget_colum.DataPropertyName = "buy_budget"
-        Me.leisure_buybudget_colum.HeaderText = "予算"
+        Me.leisure_buybudget_colum.HeaderText = "予算額"
         Me.leisure_buybudget_colum.Name = "leisure_buybudget_colum"
         Me.leisure_buybudget_colum.Width = 60
         '
         'leisure_constiming_colum
         '
         Me.leisure_constiming_colum.DataPropertyName = "cons_timing"
-        Me.leisure_constiming_colum.HeaderText = "買替周期"
+        Me.leisure_constiming_colum.HeaderText = "購入時期"
         Me.leisure_constiming_colum.Name = "leisure_constiming_colum"
         Me.leisure_constiming_colum.Width = 66
         '
         'leisure_consendage_colum
         '
         Me.leisure_consendage_colum.DataPropertyName = "cons_endage"
-        Me.leisure_consendage_colum.HeaderText = "終了年齢"
+        Me.leisure_consendage_colum.HeaderText = "継続終了年齢"
         Me.leisure_consendage_colum.Name = "leisure_consendage_colum"
-        Me.leisure_consendage_colum.Width = 66
+        Me.leisure_consendage_colum.Width = 90
         '
         'leisure_allvalue_colum
         '
         Me.leisure_allvalue_colum.DataPropertyName = "buy_val"
-        Me.leisure_allvalue_colum.HeaderText = "合計"
+        Me.leisure_allvalue_colum.HeaderText = "購入予算計"
         Me.leisure_allvalue_colum.Name = "leisure_allvalue_colum"
-        Me.leisure_allvalue_colum.Width = 60
+        Me.leisure_allvalue_colum.Width = 78
         '
         'IdDataGridViewTextBoxColumn13
         '
@@ -6901,12 +7049,55 @@ Partial Class Form1
         '
         Me.future_income_datalist.AllowUserToResizeRows = False
         Me.future_income_datalist.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.future_income_datalist.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Column71, Me.Column72, Me.DataGridViewTextBoxColumn20, Me.FamilynoDataGridViewTextBoxColumn1, Me.FamipatnoDataGridViewTextBoxColumn1, Me.FutureincnoDataGridViewTextBoxColumn})
         Me.future_income_datalist.DataSource = Me.FutureinctblBindingSource
         Me.future_income_datalist.Location = New System.Drawing.Point(6, 18)
         Me.future_income_datalist.Name = "future_income_datalist"
         Me.future_income_datalist.RowTemplate.Height = 21
         Me.future_income_datalist.Size = New System.Drawing.Size(951, 130)
         Me.future_income_datalist.TabIndex = 0
+        '
+        'Column71
+        '
+        Me.Column71.DataPropertyName = "future_inc_name"
+        Me.Column71.HeaderText = "項目"
+        Me.Column71.Name = "Column71"
+        Me.Column71.Width = 60
+        '
+        'Column72
+        '
+        Me.Column72.DataPropertyName = "future_inc_val"
+        Me.Column72.HeaderText = "金額"
+        Me.Column72.Name = "Column72"
+        Me.Column72.Width = 60
+        '
+        'DataGridViewTextBoxColumn20
+        '
+        Me.DataGridViewTextBoxColumn20.DataPropertyName = "id"
+        Me.DataGridViewTextBoxColumn20.HeaderText = "id"
+        Me.DataGridViewTextBoxColumn20.Name = "DataGridViewTextBoxColumn20"
+        Me.DataGridViewTextBoxColumn20.Visible = False
+        '
+        'FamilynoDataGridViewTextBoxColumn1
+        '
+        Me.FamilynoDataGridViewTextBoxColumn1.DataPropertyName = "family_no"
+        Me.FamilynoDataGridViewTextBoxColumn1.HeaderText = "family_no"
+        Me.FamilynoDataGridViewTextBoxColumn1.Name = "FamilynoDataGridViewTextBoxColumn1"
+        Me.FamilynoDataGridViewTextBoxColumn1.Visible = False
+        '
+        'FamipatnoDataGridViewTextBoxColumn1
+        '
+        Me.FamipatnoDataGridViewTextBoxColumn1.DataPropertyName = "fami_pat_no"
+        Me.FamipatnoDataGridViewTextBoxColumn1.HeaderText = "fami_pat_no"
+        Me.FamipatnoDataGridViewTextBoxColumn1.Name = "FamipatnoDataGridViewTextBoxColumn1"
+        Me.FamipatnoDataGridViewTextBoxColumn1.Visible = False
+        '
+        'FutureincnoDataGridViewTextBoxColumn
+        '
+        Me.FutureincnoDataGridViewTextBoxColumn.DataPropertyName = "future_inc_no"
+        Me.FutureincnoDataGridViewTextBoxColumn.HeaderText = "future_inc_no"
+        Me.FutureincnoDataGridViewTextBoxColumn.Name = "FutureincnoDataGridViewTextBoxColumn"
+        Me.FutureincnoDataGridViewTextBoxColumn.Visible = False
         '
         'future_income_all_panel
         '
@@ -6957,12 +7148,55 @@ Partial Class Form1
         '
         Me.future_payment_datalist.AllowUserToResizeRows = False
         Me.future_payment_datalist.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.future_payment_datalist.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Column73, Me.Column74, Me.DataGridViewTextBoxColumn21, Me.FamilynoDataGridViewTextBoxColumn2, Me.FamipatnoDataGridViewTextBoxColumn2, Me.FuturepaynoDataGridViewTextBoxColumn})
         Me.future_payment_datalist.DataSource = Me.FuturepaytblBindingSource
         Me.future_payment_datalist.Location = New System.Drawing.Point(6, 18)
         Me.future_payment_datalist.Name = "future_payment_datalist"
         Me.future_payment_datalist.RowTemplate.Height = 21
         Me.future_payment_datalist.Size = New System.Drawing.Size(951, 130)
         Me.future_payment_datalist.TabIndex = 0
+        '
+        'Column73
+        '
+        Me.Column73.DataPropertyName = "future_pay_name"
+        Me.Column73.HeaderText = "項目"
+        Me.Column73.Name = "Column73"
+        Me.Column73.Width = 60
+        '
+        'Column74
+        '
+        Me.Column74.DataPropertyName = "future_pay_val"
+        Me.Column74.HeaderText = "金額"
+        Me.Column74.Name = "Column74"
+        Me.Column74.Width = 60
+        '
+        'DataGridViewTextBoxColumn21
+        '
+        Me.DataGridViewTextBoxColumn21.DataPropertyName = "id"
+        Me.DataGridViewTextBoxColumn21.HeaderText = "id"
+        Me.DataGridViewTextBoxColumn21.Name = "DataGridViewTextBoxColumn21"
+        Me.DataGridViewTextBoxColumn21.Visible = False
+        '
+        'FamilynoDataGridViewTextBoxColumn2
+        '
+        Me.FamilynoDataGridViewTextBoxColumn2.DataPropertyName = "family_no"
+        Me.FamilynoDataGridViewTextBoxColumn2.HeaderText = "family_no"
+        Me.FamilynoDataGridViewTextBoxColumn2.Name = "FamilynoDataGridViewTextBoxColumn2"
+        Me.FamilynoDataGridViewTextBoxColumn2.Visible = False
+        '
+        'FamipatnoDataGridViewTextBoxColumn2
+        '
+        Me.FamipatnoDataGridViewTextBoxColumn2.DataPropertyName = "fami_pat_no"
+        Me.FamipatnoDataGridViewTextBoxColumn2.HeaderText = "fami_pat_no"
+        Me.FamipatnoDataGridViewTextBoxColumn2.Name = "FamipatnoDataGridViewTextBoxColumn2"
+        Me.FamipatnoDataGridViewTextBoxColumn2.Visible = False
+        '
+        'FuturepaynoDataGridViewTextBoxColumn
+        '
+        Me.FuturepaynoDataGridViewTextBoxColumn.DataPropertyName = "future_pay_no"
+        Me.FuturepaynoDataGridViewTextBoxColumn.HeaderText = "future_pay_no"
+        Me.FuturepaynoDataGridViewTextBoxColumn.Name = "FuturepaynoDataGridViewTextBoxColumn"
+        Me.FuturepaynoDataGridViewTextBoxColumn.Visible = False
         '
         'future_payment_all_panel
         '
@@ -7200,7 +7434,7 @@ Partial Class Form1
         '
         Me.maineme_house_datalist.AllowUserToResizeRows = False
         Me.maineme_house_datalist.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.maineme_house_datalist.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.mainemehouse_rentchangemno_colum, Me.mainemehouse_rent_colum, Me.mainemehouse_housingcosts_colum, Me.mainemehouse_mortgageremrate_colum, Me.mainemehouse_realestateno_colum, Me.mainemehouse_hhitemmno_colum, Me.mainemehouse_scheyear_colum, Me.mainemehouse_scheloc_colum, Me.mainemehouse_buildtypemno1_colum, Me.mainemehouse_buildtypemno2_colum, Me.mainemehouse_scheval_colum, Me.mainemehouse_downpayment_colum, Me.mainemehouse_houserepmno_colum, Me.mainemehouse_payyear_colum, Me.mainemehouse_interestrate_colum, Me.mainemehouse_whoaid_colum, Me.mainemehouse_aidval_colum, Me.mainemehouse_propertytax_colum, Me.mainemehouse_parkingfees_colum, Me.mainemehouse_commonexpenses_colum, Me.mainemehouse_insurance_colum, Me.mainemehouse_allvalue_colum, Me.maineme_house_val, Me.maineme_house_all_val, Me.mainemehouse_family_no_colum, Me.mainemehouse_fami_pat_no_colum, Me.mainemehouse_emergency_pat_no_colum, Me.IdDataGridViewTextBoxColumn21, Me.HousenoDataGridViewTextBoxColumn1})
+        Me.maineme_house_datalist.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.mainemehouse_rentchangemno_colum, Me.mainemehouse_rent_colum, Me.mainemehouse_housingcosts_colum, Me.mainemehouse_mortgageremrate_colum, Me.mainemehouse_realestateno_colum, Me.mainemehouse_hhitemmno_colum, Me.mainemehouse_scheyear_colum, Me.mainemehouse_scheloc_colum, Me.mainemehouse_buildtypemno1_colum, Me.mainemehouse_buildtypemno2_colum, Me.mainemehouse_scheval_colum, Me.mainemehouse_downpayment_colum, Me.mainemehouse_houserepmno_colum, Me.mainemehouse_payyear_colum, Me.mainemehouse_interestrate_colum, Me.mainemehouse_whoaid_colum, Me.mainemehouse_aidval_colum, Me.mainemehouse_propertytax_colum, Me.mainemehouse_parkingfees_colum, Me.mainemehouse_commonexpenses_colum, Me.mainemehouse_insurance_colum, Me.mainemehouse_allvalue_colum, Me.maineme_house_val, Me.maineme_house_all_val, Me.mainemehouse_family_no_colum, Me.mainemehouse_fami_pat_no_colum, Me.mainemehouse_emergency_pat_no_colum, Me.IdDataGridViewTextBoxColumn21, Me.HousenoDataGridViewTextBoxColumn1, Me.HctypemnoDataGridViewTextBoxColumn1, Me.AllexpensesDataGridViewTextBoxColumn})
         Me.maineme_house_datalist.DataSource = Me.EmehousetblBindingSource
         Me.maineme_house_datalist.Location = New System.Drawing.Point(6, 48)
         Me.maineme_house_datalist.Name = "maineme_house_datalist"
@@ -7275,17 +7509,17 @@ Partial Class Form1
         Me.mainemehouse_buildtypemno1_colum.DataSource = Me.Buildtypemst1BindingSource
         Me.mainemehouse_buildtypemno1_colum.DataPropertyName = "build_type_mno1"
         Me.mainemehouse_buildtypemno1_colum.DisplayMember = "build_type_name1"
-        Me.mainemehouse_buildtypemno1_colum.HeaderText = "建物種類"
+        Me.mainemehouse_buildtypemno1_colum.HeaderText = "建物種類１"
         Me.mainemehouse_buildtypemno1_colum.Name = "mainemehouse_buildtypemno1_colum"
         Me.mainemehouse_buildtypemno1_colum.ValueMember = "build_type_name1"
-        Me.mainemehouse_buildtypemno1_colum.Width = 66
+        Me.mainemehouse_buildtypemno1_colum.Width = 78
         '
         'mainemehouse_buildtypemno2_colum
         '
         Me.mainemehouse_buildtypemno2_colum.DataSource = Me.Buildtypemst2BindingSource
         Me.mainemehouse_buildtypemno2_colum.DataPropertyName = "build_type_mno2"
         Me.mainemehouse_buildtypemno2_colum.DisplayMember = "build_type_name2"
-        Me.mainemehouse_buildtypemno2_colum.HeaderText = "新築・中古"
+        Me.mainemehouse_buildtypemno2_colum.HeaderText = "建物種類２"
         Me.mainemehouse_buildtypemno2_colum.Name = "mainemehouse_buildtypemno2_colum"
         Me.mainemehouse_buildtypemno2_colum.ValueMember = "build_type_name2"
         Me.mainemehouse_buildtypemno2_colum.Width = 78
@@ -7293,9 +7527,9 @@ Partial Class Form1
         'mainemehouse_scheval_colum
         '
         Me.mainemehouse_scheval_colum.DataPropertyName = "sche_val"
-        Me.mainemehouse_scheval_colum.HeaderText = "予定額"
+        Me.mainemehouse_scheval_colum.HeaderText = "予定価格"
         Me.mainemehouse_scheval_colum.Name = "mainemehouse_scheval_colum"
-        Me.mainemehouse_scheval_colum.Width = 60
+        Me.mainemehouse_scheval_colum.Width = 66
         '
         'mainemehouse_downpayment_colum
         '
@@ -7373,7 +7607,7 @@ Partial Class Form1
         'mainemehouse_allvalue_colum
         '
         Me.mainemehouse_allvalue_colum.DataPropertyName = "all_val"
-        Me.mainemehouse_allvalue_colum.HeaderText = "all_val"
+        Me.mainemehouse_allvalue_colum.HeaderText = "総額"
         Me.mainemehouse_allvalue_colum.Name = "mainemehouse_allvalue_colum"
         Me.mainemehouse_allvalue_colum.Width = 60
         '
@@ -7387,9 +7621,9 @@ Partial Class Form1
         'maineme_house_all_val
         '
         Me.maineme_house_all_val.DataPropertyName = "house_all_val"
-        Me.maineme_house_all_val.HeaderText = "合計"
+        Me.maineme_house_all_val.HeaderText = "住宅費合計"
         Me.maineme_house_all_val.Name = "maineme_house_all_val"
-        Me.maineme_house_all_val.Width = 60
+        Me.maineme_house_all_val.Width = 78
         '
         'mainemehouse_family_no_colum
         '
@@ -7425,6 +7659,20 @@ Partial Class Form1
         Me.HousenoDataGridViewTextBoxColumn1.HeaderText = "house_no"
         Me.HousenoDataGridViewTextBoxColumn1.Name = "HousenoDataGridViewTextBoxColumn1"
         Me.HousenoDataGridViewTextBoxColumn1.Visible = False
+        '
+        'HctypemnoDataGridViewTextBoxColumn1
+        '
+        Me.HctypemnoDataGridViewTextBoxColumn1.DataPropertyName = "hc_type_mno"
+        Me.HctypemnoDataGridViewTextBoxColumn1.HeaderText = "住居形態"
+        Me.HctypemnoDataGridViewTextBoxColumn1.Name = "HctypemnoDataGridViewTextBoxColumn1"
+        Me.HctypemnoDataGridViewTextBoxColumn1.Visible = False
+        '
+        'AllexpensesDataGridViewTextBoxColumn
+        '
+        Me.AllexpensesDataGridViewTextBoxColumn.DataPropertyName = "all_expenses"
+        Me.AllexpensesDataGridViewTextBoxColumn.HeaderText = "総額"
+        Me.AllexpensesDataGridViewTextBoxColumn.Name = "AllexpensesDataGridViewTextBoxColumn"
+        Me.AllexpensesDataGridViewTextBoxColumn.Visible = False
         '
         'maineme_house_all_panel
         '
@@ -7521,44 +7769,44 @@ Partial Class Form1
         'mainemedurablegoods_name_colum
         '
         Me.mainemedurablegoods_name_colum.DataPropertyName = "durable_goods_name"
-        Me.mainemedurablegoods_name_colum.HeaderText = "品目"
+        Me.mainemedurablegoods_name_colum.HeaderText = "項目"
         Me.mainemedurablegoods_name_colum.Name = "mainemedurablegoods_name_colum"
         Me.mainemedurablegoods_name_colum.Width = 60
         '
         'mainemedurablegoods_buyschetime_colum
         '
         Me.mainemedurablegoods_buyschetime_colum.DataPropertyName = "buy_sche_time"
-        Me.mainemedurablegoods_buyschetime_colum.HeaderText = "購入予定"
+        Me.mainemedurablegoods_buyschetime_colum.HeaderText = "購入予定年次"
         Me.mainemedurablegoods_buyschetime_colum.Name = "mainemedurablegoods_buyschetime_colum"
-        Me.mainemedurablegoods_buyschetime_colum.Width = 66
+        Me.mainemedurablegoods_buyschetime_colum.Width = 90
         '
         'mainemedurablegoods_buybudget_colum
         '
         Me.mainemedurablegoods_buybudget_colum.DataPropertyName = "buy_budget"
-        Me.mainemedurablegoods_buybudget_colum.HeaderText = "予算"
+        Me.mainemedurablegoods_buybudget_colum.HeaderText = "予算額"
         Me.mainemedurablegoods_buybudget_colum.Name = "mainemedurablegoods_buybudget_colum"
         Me.mainemedurablegoods_buybudget_colum.Width = 60
         '
         'mainemedurablegoods_constiming_colum
         '
         Me.mainemedurablegoods_constiming_colum.DataPropertyName = "cons_timing"
-        Me.mainemedurablegoods_constiming_colum.HeaderText = "買替周期"
+        Me.mainemedurablegoods_constiming_colum.HeaderText = "購入時期"
         Me.mainemedurablegoods_constiming_colum.Name = "mainemedurablegoods_constiming_colum"
         Me.mainemedurablegoods_constiming_colum.Width = 66
         '
         'mainemedurablegoods_consendage_colum
         '
         Me.mainemedurablegoods_consendage_colum.DataPropertyName = "cons_endage"
-        Me.mainemedurablegoods_consendage_colum.HeaderText = "終了年齢"
+        Me.mainemedurablegoods_consendage_colum.HeaderText = "継続終了年齢"
         Me.mainemedurablegoods_consendage_colum.Name = "mainemedurablegoods_consendage_colum"
-        Me.mainemedurablegoods_consendage_colum.Width = 66
+        Me.mainemedurablegoods_consendage_colum.Width = 90
         '
         'mainemedurablegoods_allvalue_colum
         '
         Me.mainemedurablegoods_allvalue_colum.DataPropertyName = "buy_val"
-        Me.mainemedurablegoods_allvalue_colum.HeaderText = "合計"
+        Me.mainemedurablegoods_allvalue_colum.HeaderText = "購入予算計"
         Me.mainemedurablegoods_allvalue_colum.Name = "mainemedurablegoods_allvalue_colum"
-        Me.mainemedurablegoods_allvalue_colum.Width = 60
+        Me.mainemedurablegoods_allvalue_colum.Width = 78
         '
         'IdDataGridViewTextBoxColumn31
         '
@@ -7697,44 +7945,44 @@ Partial Class Form1
         'mainemeleisure_name_colum
         '
         Me.mainemeleisure_name_colum.DataPropertyName = "leisure_name"
-        Me.mainemeleisure_name_colum.HeaderText = "項目"
+        Me.mainemeleisure_name_colum.HeaderText = "レジャー資金"
         Me.mainemeleisure_name_colum.Name = "mainemeleisure_name_colum"
-        Me.mainemeleisure_name_colum.Width = 60
+        Me.mainemeleisure_name_colum.Width = 90
         '
         'mainemeleisure_buyschetime_colum
         '
         Me.mainemeleisure_buyschetime_colum.DataPropertyName = "buy_sche_time"
-        Me.mainemeleisure_buyschetime_colum.HeaderText = "購入予定"
+        Me.mainemeleisure_buyschetime_colum.HeaderText = "購入予定年次"
         Me.mainemeleisure_buyschetime_colum.Name = "mainemeleisure_buyschetime_colum"
-        Me.mainemeleisure_buyschetime_colum.Width = 66
+        Me.mainemeleisure_buyschetime_colum.Width = 90
         '
         'mainemeleisure_buybudget_colum
         '
         Me.mainemeleisure_buybudget_colum.DataPropertyName = "buy_budget"
-        Me.mainemeleisure_buybudget_colum.HeaderText = "予算"
+        Me.mainemeleisure_buybudget_colum.HeaderText = "予算額"
         Me.mainemeleisure_buybudget_colum.Name = "mainemeleisure_buybudget_colum"
         Me.mainemeleisure_buybudget_colum.Width = 60
         '
         'mainemeleisure_constiming_colum
         '
         Me.mainemeleisure_constiming_colum.DataPropertyName = "cons_timing"
-        Me.mainemeleisure_constiming_colum.HeaderText = "買替周期"
+        Me.mainemeleisure_constiming_colum.HeaderText = "購入時期"
         Me.mainemeleisure_constiming_colum.Name = "mainemeleisure_constiming_colum"
         Me.mainemeleisure_constiming_colum.Width = 66
         '
         'mainemeleisure_consendage_colum
         '
         Me.mainemeleisure_consendage_colum.DataPropertyName = "cons_endage"
-        Me.mainemeleisure_consendage_colum.HeaderText = "終了年齢"
+        Me.mainemeleisure_consendage_colum.HeaderText = "継続終了年齢"
         Me.mainemeleisure_consendage_colum.Name = "mainemeleisure_consendage_colum"
-        Me.mainemeleisure_consendage_colum.Width = 66
+        Me.mainemeleisure_consendage_colum.Width = 90
         '
         'mainemeleisure_allvalue_colum
         '
         Me.mainemeleisure_allvalue_colum.DataPropertyName = "buy_val"
-        Me.mainemeleisure_allvalue_colum.HeaderText = "合計"
+        Me.mainemeleisure_allvalue_colum.HeaderText = "購入予算計"
         Me.mainemeleisure_allvalue_colum.Name = "mainemeleisure_allvalue_colum"
-        Me.mainemeleisure_allvalue_colum.Width = 60
+        Me.mainemeleisure_allvalue_colum.Width = 78
         '
         'IdDataGridViewTextBoxColumn26
         '
@@ -9055,257 +9303,6 @@ Partial Class Form1
         Me.maineme_chi_edu6.Name = "maineme_chi_edu6"
         Me.maineme_chi_edu6.Size = New System.Drawing.Size(957, 124)
         Me.maineme_chi_edu6.TabIndex = 4
-        '
-        'maineme_chi_edu_grade_label6
-        '
-        Me.maineme_chi_edu_grade_label6.AutoSize = True
-        Me.maineme_chi_edu_grade_label6.Location = New System.Drawing.Point(413, 8)
-        Me.maineme_chi_edu_grade_label6.Name = "maineme_chi_edu_grade_label6"
-        Me.maineme_chi_edu_grade_label6.Size = New System.Drawing.Size(30, 12)
-        Me.maineme_chi_edu_grade_label6.TabIndex = 0
-        Me.maineme_chi_edu_grade_label6.Text = "年生"
-        '
-        'maineme_chi_edu_year_label6
-        '
-        Me.maineme_chi_edu_year_label6.AutoSize = True
-        Me.maineme_chi_edu_year_label6.Location = New System.Drawing.Point(351, 8)
-        Me.maineme_chi_edu_year_label6.Name = "maineme_chi_edu_year_label6"
-        Me.maineme_chi_edu_year_label6.Size = New System.Drawing.Size(30, 12)
-        Me.maineme_chi_edu_year_label6.TabIndex = 1
-        Me.maineme_chi_edu_year_label6.Text = "学年"
-        '
-        'maineme_chi_edu_year_text6
-        '
-        Me.maineme_chi_edu_year_text6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_6BindingSource, "sch_status_grade", True))
-        Me.maineme_chi_edu_year_text6.Location = New System.Drawing.Point(387, 8)
-        Me.maineme_chi_edu_year_text6.Name = "maineme_chi_edu_year_text6"
-        Me.maineme_chi_edu_year_text6.Size = New System.Drawing.Size(20, 12)
-        Me.maineme_chi_edu_year_text6.TabIndex = 2
-        '
-        'maineme_chi_edu_status_label6
-        '
-        Me.maineme_chi_edu_status_label6.AutoSize = True
-        Me.maineme_chi_edu_status_label6.Location = New System.Drawing.Point(229, 8)
-        Me.maineme_chi_edu_status_label6.Name = "maineme_chi_edu_status_label6"
-        Me.maineme_chi_edu_status_label6.Size = New System.Drawing.Size(50, 12)
-        Me.maineme_chi_edu_status_label6.TabIndex = 3
-        Me.maineme_chi_edu_status_label6.Text = "就学状況"
-        '
-        'maineme_chi_edu_status_combo6
-        '
-        Me.maineme_chi_edu_status_combo6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_6BindingSource, "sch_status_mno", True))
-        Me.maineme_chi_edu_status_combo6.Location = New System.Drawing.Point(285, 8)
-        Me.maineme_chi_edu_status_combo6.Name = "maineme_chi_edu_status_combo6"
-        Me.maineme_chi_edu_status_combo6.Size = New System.Drawing.Size(60, 12)
-        Me.maineme_chi_edu_status_combo6.TabIndex = 4
-        '
-        'maineme_chi_edu_fs_age_label6
-        '
-        Me.maineme_chi_edu_fs_age_label6.AutoSize = True
-        Me.maineme_chi_edu_fs_age_label6.Location = New System.Drawing.Point(183, 8)
-        Me.maineme_chi_edu_fs_age_label6.Name = "maineme_chi_edu_fs_age_label6"
-        Me.maineme_chi_edu_fs_age_label6.Size = New System.Drawing.Size(40, 12)
-        Me.maineme_chi_edu_fs_age_label6.TabIndex = 5
-        '
-        'maineme_chi_edu_age_label6
-        '
-        Me.maineme_chi_edu_age_label6.AutoSize = True
-        Me.maineme_chi_edu_age_label6.Location = New System.Drawing.Point(147, 8)
-        Me.maineme_chi_edu_age_label6.Name = "maineme_chi_edu_age_label6"
-        Me.maineme_chi_edu_age_label6.Size = New System.Drawing.Size(30, 12)
-        Me.maineme_chi_edu_age_label6.TabIndex = 6
-        Me.maineme_chi_edu_age_label6.Text = "年齢"
-        '
-        'maineme_chi_edu_fsno_label6
-        '
-        Me.maineme_chi_edu_fsno_label6.AutoSize = True
-        Me.maineme_chi_edu_fsno_label6.Location = New System.Drawing.Point(5, 8)
-        Me.maineme_chi_edu_fsno_label6.Name = "maineme_chi_edu_fsno_label6"
-        Me.maineme_chi_edu_fsno_label6.Size = New System.Drawing.Size(40, 12)
-        Me.maineme_chi_edu_fsno_label6.TabIndex = 7
-        Me.maineme_chi_edu_fsno_label6.Text = "お子様"
-        '
-        'maineme_chi_edu_fsno_text6
-        '
-        Me.maineme_chi_edu_fsno_text6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_6BindingSource, "child_edu_fs_no", True))
-        Me.maineme_chi_edu_fsno_text6.Location = New System.Drawing.Point(51, 8)
-        Me.maineme_chi_edu_fsno_text6.Name = "maineme_chi_edu_fsno_text6"
-        Me.maineme_chi_edu_fsno_text6.Size = New System.Drawing.Size(90, 12)
-        Me.maineme_chi_edu_fsno_text6.TabIndex = 8
-        '
-        'maineme_chi_edu_school_val_panel6
-        '
-        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_mid_school_val6)
-        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_kind_school_val6)
-        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_colleges_val_label6)
-        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_college_val_det_btn6)
-        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_college_val_label6)
-        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_high_val_det_btn6)
-        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_high_val_label6)
-        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_mid_val_det_btn6)
-        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_mid_val_label6)
-        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_ele_val_det_btn6)
-        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_ele_val_label6)
-        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_kind_val_det_btn6)
-        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_kind_val_label6)
-        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_school_val_label6)
-        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_all_val_label6)
-        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_ele_school_val6)
-        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_high_school_val6)
-        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_college_school_val6)
-        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_school_test_val_btn6)
-        Me.maineme_chi_edu_school_val_panel6.Location = New System.Drawing.Point(3, 74)
-        Me.maineme_chi_edu_school_val_panel6.Name = "maineme_chi_edu_school_val_panel6"
-        Me.maineme_chi_edu_school_val_panel6.Size = New System.Drawing.Size(845, 46)
-        Me.maineme_chi_edu_school_val_panel6.TabIndex = 9
-        '
-        'maineme_chi_edu_mid_school_val6
-        '
-        Me.maineme_chi_edu_mid_school_val6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_6BindingSource, "mid_school_val", True))
-        Me.maineme_chi_edu_mid_school_val6.Location = New System.Drawing.Point(290, 19)
-        Me.maineme_chi_edu_mid_school_val6.Name = "maineme_chi_edu_mid_school_val6"
-        Me.maineme_chi_edu_mid_school_val6.Size = New System.Drawing.Size(58, 19)
-        Me.maineme_chi_edu_mid_school_val6.TabIndex = 0
-        '
-        'maineme_chi_edu_kind_school_val6
-        '
-        Me.maineme_chi_edu_kind_school_val6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_6BindingSource, "kind_school_val", True))
-        Me.maineme_chi_edu_kind_school_val6.Location = New System.Drawing.Point(70, 19)
-        Me.maineme_chi_edu_kind_school_val6.Name = "maineme_chi_edu_kind_school_val6"
-        Me.maineme_chi_edu_kind_school_val6.Size = New System.Drawing.Size(58, 19)
-        Me.maineme_chi_edu_kind_school_val6.TabIndex = 1
-        '
-        'maineme_chi_edu_colleges_val_label6
-        '
-        Me.maineme_chi_edu_colleges_val_label6.AutoSize = True
-        Me.maineme_chi_edu_colleges_val_label6.Location = New System.Drawing.Point(620, 3)
-        Me.maineme_chi_edu_colleges_val_label6.Name = "maineme_chi_edu_colleges_val_label6"
-        Me.maineme_chi_edu_colleges_val_label6.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_colleges_val_label6.TabIndex = 2
-        Me.maineme_chi_edu_colleges_val_label6.Text = "大学等"
-        '
-        'maineme_chi_edu_college_val_det_btn6
-        '
-        Me.maineme_chi_edu_college_val_det_btn6.Location = New System.Drawing.Point(570, 18)
-        Me.maineme_chi_edu_college_val_det_btn6.Name = "maineme_chi_edu_college_val_det_btn6"
-        Me.maineme_chi_edu_college_val_det_btn6.Size = New System.Drawing.Size(40, 21)
-        Me.maineme_chi_edu_college_val_det_btn6.TabIndex = 3
-        Me.maineme_chi_edu_college_val_det_btn6.Text = "詳細"
-        Me.maineme_chi_edu_college_val_det_btn6.UseVisualStyleBackColor = True
-        '
-        'maineme_chi_edu_college_val_label6
-        '
-        Me.maineme_chi_edu_college_val_label6.AutoSize = True
-        Me.maineme_chi_edu_college_val_label6.Location = New System.Drawing.Point(510, 3)
-        Me.maineme_chi_edu_college_val_label6.Name = "maineme_chi_edu_college_val_label6"
-        Me.maineme_chi_edu_college_val_label6.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_college_val_label6.TabIndex = 4
-        Me.maineme_chi_edu_college_val_label6.Text = "大学"
-        '
-        'maineme_chi_edu_high_val_det_btn6
-        '
-        Me.maineme_chi_edu_high_val_det_btn6.Location = New System.Drawing.Point(460, 18)
-        Me.maineme_chi_edu_high_val_det_btn6.Name = "maineme_chi_edu_high_val_det_btn6"
-        Me.maineme_chi_edu_high_val_det_btn6.Size = New System.Drawing.Size(40, 21)
-        Me.maineme_chi_edu_high_val_det_btn6.TabIndex = 5
-        Me.maineme_chi_edu_high_val_det_btn6.Text = "詳細"
-        Me.maineme_chi_edu_high_val_det_btn6.UseVisualStyleBackColor = True
-        '
-        'maineme_chi_edu_high_val_label6
-        '
-        Me.maineme_chi_edu_high_val_label6.AutoSize = True
-        Me.maineme_chi_edu_high_val_label6.Location = New System.Drawing.Point(400, 3)
-        Me.maineme_chi_edu_high_val_label6.Name = "maineme_chi_edu_high_val_label6"
-        Me.maineme_chi_edu_high_val_label6.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_high_val_label6.TabIndex = 6
-        Me.maineme_chi_edu_high_val_label6.Text = "高校"
-        '
-        'maineme_chi_edu_mid_val_det_btn6
-        '
-        Me.maineme_chi_edu_mid_val_det_btn6.Location = New System.Drawing.Point(350, 18)
-        Me.maineme_chi_edu_mid_val_det_btn6.Name = "maineme_chi_edu_mid_val_det_btn6"
-        Me.maineme_chi_edu_mid_val_det_btn6.Size = New System.Drawing.Size(40, 21)
-        Me.maineme_chi_edu_mid_val_det_btn6.TabIndex = 7
-        Me.maineme_chi_edu_mid_val_det_btn6.Text = "詳細"
-        Me.maineme_chi_edu_mid_val_det_btn6.UseVisualStyleBackColor = True
-        '
-        'maineme_chi_edu_mid_val_label6
-        '
-        Me.maineme_chi_edu_mid_val_label6.AutoSize = True
-        Me.maineme_chi_edu_mid_val_label6.Location = New System.Drawing.Point(290, 3)
-        Me.maineme_chi_edu_mid_val_label6.Name = "maineme_chi_edu_mid_val_label6"
-        Me.maineme_chi_edu_mid_val_label6.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_mid_val_label6.TabIndex = 8
-        Me.maineme_chi_edu_mid_val_label6.Text = "中学校"
-        '
-        'maineme_chi_edu_ele_val_det_btn6
-        '
-        Me.maineme_chi_edu_ele_val_det_btn6.Location = New System.Drawing.Point(240, 18)
-        Me.maineme_chi_edu_ele_val_det_btn6.Name = "maineme_chi_edu_ele_val_det_btn6"
-        Me.maineme_chi_edu_ele_val_det_btn6.Size = New System.Drawing.Size(40, 21)
-        Me.maineme_chi_edu_ele_val_det_btn6.TabIndex = 9
-        Me.maineme_chi_edu_ele_val_det_btn6.Text = "詳細"
-        Me.maineme_chi_edu_ele_val_det_btn6.UseVisualStyleBackColor = True
-        '
-        'maineme_chi_edu_ele_val_label6
-        '
-        Me.maineme_chi_edu_ele_val_label6.AutoSize = True
-        Me.maineme_chi_edu_ele_val_label6.Location = New System.Drawing.Point(180, 3)
-        Me.maineme_chi_edu_ele_val_label6.Name = "maineme_chi_edu_ele_val_label6"
-        Me.maineme_chi_edu_ele_val_label6.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_ele_val_label6.TabIndex = 10
-        Me.maineme_chi_edu_ele_val_label6.Text = "小学校"
-        '
-        'maineme_chi_edu_kind_val_det_btn6
-        '
-        Me.maineme_chi_edu_kind_val_det_btn6.Location = New System.Drawing.Point(130, 18)
-        Me.maineme_chi_edu_kind_val_det_btn6.Name = "maineme_chi_edu_kind_val_det_btn6"
-        Me.maineme_chi_edu_kind_val_det_btn6.Size = New System.Drawing.Size(40, 21)
-        Me.maineme_chi_edu_kind_val_det_btn6.TabIndex = 11
-        Me.maineme_chi_edu_kind_val_det_btn6.Text = "詳細"
-        Me.maineme_chi_edu_kind_val_det_btn6.UseVisualStyleBackColor = True
-        '
-        'maineme_chi_edu_kind_val_label6
-        '
-        Me.maineme_chi_edu_kind_val_label6.AutoSize = True
-        Me.maineme_chi_edu_kind_val_label6.Location = New System.Drawing.Point(70, 3)
-        Me.maineme_chi_edu_kind_val_label6.Name = "maineme_chi_edu_kind_val_label6"
-        Me.maineme_chi_edu_kind_val_label6.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_kind_val_label6.TabIndex = 12
-        Me.maineme_chi_edu_kind_val_label6.Text = "幼稚園"
-        '
-        'maineme_chi_edu_school_val_label6
-        '
-        Me.maineme_chi_edu_school_val_label6.AutoSize = True
-        Me.maineme_chi_edu_school_val_label6.Location = New System.Drawing.Point(5, 24)
-        Me.maineme_chi_edu_school_val_label6.Name = "maineme_chi_edu_school_val_label6"
-        Me.maineme_chi_edu_school_val_label6.Size = New System.Drawing.Size(60, 12)
-        Me.maineme_chi_edu_school_val_label6.TabIndex = 13
-        Me.maineme_chi_edu_school_val_label6.Text = "教育費"
-        '
-        'maineme_chi_edu_all_val_label6
-        '
-        Me.maineme_chi_edu_all_val_label6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_6BindingSource, "all_val", True))
-        Me.maineme_chi_edu_all_val_label6.Location = New System.Drawing.Point(3, 17)
-        Me.maineme_chi_edu_all_val_label6.Name = "maineme_chi_edu_all_val_label6"
-        Me.maineme_chi_edu_all_val_label6.Size = New System.Drawing.Size(80, 12)
-        Me.maineme_chi_edu_all_val_label6.TabIndex = 14
-        '
-        'maineme_chi_edu_ele_school_val6
-        '
-        Me.maineme_chi_edu_ele_school_val6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_6BindingSource, "ele_school_val", True))
-        Me.maineme_chi_edu_ele_school_val6.Location = New System.Drawing.Point(180, 19)
-        Me.maineme_chi_edu_ele_school_val6.Name = "maineme_chi_edu_ele_school_val6"
-        Me.maineme_chi_edu_ele_school_val6.Size = New System.Drawing.Size(58, 19)
-        Me.maineme_chi_edu_ele_school_val6.TabIndex = 15
-        '
-        'maineme_chi_edu_high_school_val6
-        '
-        Me.maineme_chi_edu_high_school_val6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_6BindingSource, "high_school_val", True))
-        Me.maineme_chi_edu_high_school_val6.Location = New System.Drawing.Point(400, 19)
-        Me.maineme_chi_edu_high_school_val6.Name = "maineme_chi_edu_high_school_val6"
-        Me.maineme_chi_edu_high_school_val6.Size = New System.Drawing.Size(58, 19)
-        Me.maineme_chi_edu_high_school_val6.TabIndex = 16
     End Sub
 
 End Class

@@ -7,6 +7,257 @@ Partial Class Form1
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponentPart3()
         '
+        'maineme_chi_edu_grade_label6
+        '
+        Me.maineme_chi_edu_grade_label6.AutoSize = True
+        Me.maineme_chi_edu_grade_label6.Location = New System.Drawing.Point(413, 8)
+        Me.maineme_chi_edu_grade_label6.Name = "maineme_chi_edu_grade_label6"
+        Me.maineme_chi_edu_grade_label6.Size = New System.Drawing.Size(30, 12)
+        Me.maineme_chi_edu_grade_label6.TabIndex = 0
+        Me.maineme_chi_edu_grade_label6.Text = "年生"
+        '
+        'maineme_chi_edu_year_label6
+        '
+        Me.maineme_chi_edu_year_label6.AutoSize = True
+        Me.maineme_chi_edu_year_label6.Location = New System.Drawing.Point(351, 8)
+        Me.maineme_chi_edu_year_label6.Name = "maineme_chi_edu_year_label6"
+        Me.maineme_chi_edu_year_label6.Size = New System.Drawing.Size(30, 12)
+        Me.maineme_chi_edu_year_label6.TabIndex = 1
+        Me.maineme_chi_edu_year_label6.Text = "学年"
+        '
+        'maineme_chi_edu_year_text6
+        '
+        Me.maineme_chi_edu_year_text6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_6BindingSource, "sch_status_grade", True))
+        Me.maineme_chi_edu_year_text6.Location = New System.Drawing.Point(387, 8)
+        Me.maineme_chi_edu_year_text6.Name = "maineme_chi_edu_year_text6"
+        Me.maineme_chi_edu_year_text6.Size = New System.Drawing.Size(20, 12)
+        Me.maineme_chi_edu_year_text6.TabIndex = 2
+        '
+        'maineme_chi_edu_status_label6
+        '
+        Me.maineme_chi_edu_status_label6.AutoSize = True
+        Me.maineme_chi_edu_status_label6.Location = New System.Drawing.Point(229, 8)
+        Me.maineme_chi_edu_status_label6.Name = "maineme_chi_edu_status_label6"
+        Me.maineme_chi_edu_status_label6.Size = New System.Drawing.Size(50, 12)
+        Me.maineme_chi_edu_status_label6.TabIndex = 3
+        Me.maineme_chi_edu_status_label6.Text = "就学状況"
+        '
+        'maineme_chi_edu_status_combo6
+        '
+        Me.maineme_chi_edu_status_combo6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_6BindingSource, "sch_status_mno", True))
+        Me.maineme_chi_edu_status_combo6.Location = New System.Drawing.Point(285, 8)
+        Me.maineme_chi_edu_status_combo6.Name = "maineme_chi_edu_status_combo6"
+        Me.maineme_chi_edu_status_combo6.Size = New System.Drawing.Size(60, 12)
+        Me.maineme_chi_edu_status_combo6.TabIndex = 4
+        '
+        'maineme_chi_edu_fs_age_label6
+        '
+        Me.maineme_chi_edu_fs_age_label6.AutoSize = True
+        Me.maineme_chi_edu_fs_age_label6.Location = New System.Drawing.Point(183, 8)
+        Me.maineme_chi_edu_fs_age_label6.Name = "maineme_chi_edu_fs_age_label6"
+        Me.maineme_chi_edu_fs_age_label6.Size = New System.Drawing.Size(40, 12)
+        Me.maineme_chi_edu_fs_age_label6.TabIndex = 5
+        '
+        'maineme_chi_edu_age_label6
+        '
+        Me.maineme_chi_edu_age_label6.AutoSize = True
+        Me.maineme_chi_edu_age_label6.Location = New System.Drawing.Point(147, 8)
+        Me.maineme_chi_edu_age_label6.Name = "maineme_chi_edu_age_label6"
+        Me.maineme_chi_edu_age_label6.Size = New System.Drawing.Size(30, 12)
+        Me.maineme_chi_edu_age_label6.TabIndex = 6
+        Me.maineme_chi_edu_age_label6.Text = "年齢"
+        '
+        'maineme_chi_edu_fsno_label6
+        '
+        Me.maineme_chi_edu_fsno_label6.AutoSize = True
+        Me.maineme_chi_edu_fsno_label6.Location = New System.Drawing.Point(5, 8)
+        Me.maineme_chi_edu_fsno_label6.Name = "maineme_chi_edu_fsno_label6"
+        Me.maineme_chi_edu_fsno_label6.Size = New System.Drawing.Size(40, 12)
+        Me.maineme_chi_edu_fsno_label6.TabIndex = 7
+        Me.maineme_chi_edu_fsno_label6.Text = "お子様"
+        '
+        'maineme_chi_edu_fsno_text6
+        '
+        Me.maineme_chi_edu_fsno_text6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_6BindingSource, "child_edu_fs_no", True))
+        Me.maineme_chi_edu_fsno_text6.Location = New System.Drawing.Point(51, 8)
+        Me.maineme_chi_edu_fsno_text6.Name = "maineme_chi_edu_fsno_text6"
+        Me.maineme_chi_edu_fsno_text6.Size = New System.Drawing.Size(90, 12)
+        Me.maineme_chi_edu_fsno_text6.TabIndex = 8
+        '
+        'maineme_chi_edu_school_val_panel6
+        '
+        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_mid_school_val6)
+        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_kind_school_val6)
+        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_colleges_val_label6)
+        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_college_val_det_btn6)
+        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_college_val_label6)
+        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_high_val_det_btn6)
+        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_high_val_label6)
+        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_mid_val_det_btn6)
+        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_mid_val_label6)
+        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_ele_val_det_btn6)
+        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_ele_val_label6)
+        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_kind_val_det_btn6)
+        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_kind_val_label6)
+        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_school_val_label6)
+        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_all_val_label6)
+        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_ele_school_val6)
+        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_high_school_val6)
+        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_college_school_val6)
+        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_school_test_val_btn6)
+        Me.maineme_chi_edu_school_val_panel6.Location = New System.Drawing.Point(3, 74)
+        Me.maineme_chi_edu_school_val_panel6.Name = "maineme_chi_edu_school_val_panel6"
+        Me.maineme_chi_edu_school_val_panel6.Size = New System.Drawing.Size(845, 46)
+        Me.maineme_chi_edu_school_val_panel6.TabIndex = 9
+        '
+        'maineme_chi_edu_mid_school_val6
+        '
+        Me.maineme_chi_edu_mid_school_val6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_6BindingSource, "mid_school_val", True))
+        Me.maineme_chi_edu_mid_school_val6.Location = New System.Drawing.Point(290, 19)
+        Me.maineme_chi_edu_mid_school_val6.Name = "maineme_chi_edu_mid_school_val6"
+        Me.maineme_chi_edu_mid_school_val6.Size = New System.Drawing.Size(58, 19)
+        Me.maineme_chi_edu_mid_school_val6.TabIndex = 0
+        '
+        'maineme_chi_edu_kind_school_val6
+        '
+        Me.maineme_chi_edu_kind_school_val6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_6BindingSource, "kind_school_val", True))
+        Me.maineme_chi_edu_kind_school_val6.Location = New System.Drawing.Point(70, 19)
+        Me.maineme_chi_edu_kind_school_val6.Name = "maineme_chi_edu_kind_school_val6"
+        Me.maineme_chi_edu_kind_school_val6.Size = New System.Drawing.Size(58, 19)
+        Me.maineme_chi_edu_kind_school_val6.TabIndex = 1
+        '
+        'maineme_chi_edu_colleges_val_label6
+        '
+        Me.maineme_chi_edu_colleges_val_label6.AutoSize = True
+        Me.maineme_chi_edu_colleges_val_label6.Location = New System.Drawing.Point(620, 3)
+        Me.maineme_chi_edu_colleges_val_label6.Name = "maineme_chi_edu_colleges_val_label6"
+        Me.maineme_chi_edu_colleges_val_label6.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_colleges_val_label6.TabIndex = 2
+        Me.maineme_chi_edu_colleges_val_label6.Text = "大学等"
+        '
+        'maineme_chi_edu_college_val_det_btn6
+        '
+        Me.maineme_chi_edu_college_val_det_btn6.Location = New System.Drawing.Point(570, 18)
+        Me.maineme_chi_edu_college_val_det_btn6.Name = "maineme_chi_edu_college_val_det_btn6"
+        Me.maineme_chi_edu_college_val_det_btn6.Size = New System.Drawing.Size(40, 21)
+        Me.maineme_chi_edu_college_val_det_btn6.TabIndex = 3
+        Me.maineme_chi_edu_college_val_det_btn6.Text = "詳細"
+        Me.maineme_chi_edu_college_val_det_btn6.UseVisualStyleBackColor = True
+        '
+        'maineme_chi_edu_college_val_label6
+        '
+        Me.maineme_chi_edu_college_val_label6.AutoSize = True
+        Me.maineme_chi_edu_college_val_label6.Location = New System.Drawing.Point(510, 3)
+        Me.maineme_chi_edu_college_val_label6.Name = "maineme_chi_edu_college_val_label6"
+        Me.maineme_chi_edu_college_val_label6.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_college_val_label6.TabIndex = 4
+        Me.maineme_chi_edu_college_val_label6.Text = "大学"
+        '
+        'maineme_chi_edu_high_val_det_btn6
+        '
+        Me.maineme_chi_edu_high_val_det_btn6.Location = New System.Drawing.Point(460, 18)
+        Me.maineme_chi_edu_high_val_det_btn6.Name = "maineme_chi_edu_high_val_det_btn6"
+        Me.maineme_chi_edu_high_val_det_btn6.Size = New System.Drawing.Size(40, 21)
+        Me.maineme_chi_edu_high_val_det_btn6.TabIndex = 5
+        Me.maineme_chi_edu_high_val_det_btn6.Text = "詳細"
+        Me.maineme_chi_edu_high_val_det_btn6.UseVisualStyleBackColor = True
+        '
+        'maineme_chi_edu_high_val_label6
+        '
+        Me.maineme_chi_edu_high_val_label6.AutoSize = True
+        Me.maineme_chi_edu_high_val_label6.Location = New System.Drawing.Point(400, 3)
+        Me.maineme_chi_edu_high_val_label6.Name = "maineme_chi_edu_high_val_label6"
+        Me.maineme_chi_edu_high_val_label6.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_high_val_label6.TabIndex = 6
+        Me.maineme_chi_edu_high_val_label6.Text = "高校"
+        '
+        'maineme_chi_edu_mid_val_det_btn6
+        '
+        Me.maineme_chi_edu_mid_val_det_btn6.Location = New System.Drawing.Point(350, 18)
+        Me.maineme_chi_edu_mid_val_det_btn6.Name = "maineme_chi_edu_mid_val_det_btn6"
+        Me.maineme_chi_edu_mid_val_det_btn6.Size = New System.Drawing.Size(40, 21)
+        Me.maineme_chi_edu_mid_val_det_btn6.TabIndex = 7
+        Me.maineme_chi_edu_mid_val_det_btn6.Text = "詳細"
+        Me.maineme_chi_edu_mid_val_det_btn6.UseVisualStyleBackColor = True
+        '
+        'maineme_chi_edu_mid_val_label6
+        '
+        Me.maineme_chi_edu_mid_val_label6.AutoSize = True
+        Me.maineme_chi_edu_mid_val_label6.Location = New System.Drawing.Point(290, 3)
+        Me.maineme_chi_edu_mid_val_label6.Name = "maineme_chi_edu_mid_val_label6"
+        Me.maineme_chi_edu_mid_val_label6.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_mid_val_label6.TabIndex = 8
+        Me.maineme_chi_edu_mid_val_label6.Text = "中学校"
+        '
+        'maineme_chi_edu_ele_val_det_btn6
+        '
+        Me.maineme_chi_edu_ele_val_det_btn6.Location = New System.Drawing.Point(240, 18)
+        Me.maineme_chi_edu_ele_val_det_btn6.Name = "maineme_chi_edu_ele_val_det_btn6"
+        Me.maineme_chi_edu_ele_val_det_btn6.Size = New System.Drawing.Size(40, 21)
+        Me.maineme_chi_edu_ele_val_det_btn6.TabIndex = 9
+        Me.maineme_chi_edu_ele_val_det_btn6.Text = "詳細"
+        Me.maineme_chi_edu_ele_val_det_btn6.UseVisualStyleBackColor = True
+        '
+        'maineme_chi_edu_ele_val_label6
+        '
+        Me.maineme_chi_edu_ele_val_label6.AutoSize = True
+        Me.maineme_chi_edu_ele_val_label6.Location = New System.Drawing.Point(180, 3)
+        Me.maineme_chi_edu_ele_val_label6.Name = "maineme_chi_edu_ele_val_label6"
+        Me.maineme_chi_edu_ele_val_label6.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_ele_val_label6.TabIndex = 10
+        Me.maineme_chi_edu_ele_val_label6.Text = "小学校"
+        '
+        'maineme_chi_edu_kind_val_det_btn6
+        '
+        Me.maineme_chi_edu_kind_val_det_btn6.Location = New System.Drawing.Point(130, 18)
+        Me.maineme_chi_edu_kind_val_det_btn6.Name = "maineme_chi_edu_kind_val_det_btn6"
+        Me.maineme_chi_edu_kind_val_det_btn6.Size = New System.Drawing.Size(40, 21)
+        Me.maineme_chi_edu_kind_val_det_btn6.TabIndex = 11
+        Me.maineme_chi_edu_kind_val_det_btn6.Text = "詳細"
+        Me.maineme_chi_edu_kind_val_det_btn6.UseVisualStyleBackColor = True
+        '
+        'maineme_chi_edu_kind_val_label6
+        '
+        Me.maineme_chi_edu_kind_val_label6.AutoSize = True
+        Me.maineme_chi_edu_kind_val_label6.Location = New System.Drawing.Point(70, 3)
+        Me.maineme_chi_edu_kind_val_label6.Name = "maineme_chi_edu_kind_val_label6"
+        Me.maineme_chi_edu_kind_val_label6.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_kind_val_label6.TabIndex = 12
+        Me.maineme_chi_edu_kind_val_label6.Text = "幼稚園"
+        '
+        'maineme_chi_edu_school_val_label6
+        '
+        Me.maineme_chi_edu_school_val_label6.AutoSize = True
+        Me.maineme_chi_edu_school_val_label6.Location = New System.Drawing.Point(5, 24)
+        Me.maineme_chi_edu_school_val_label6.Name = "maineme_chi_edu_school_val_label6"
+        Me.maineme_chi_edu_school_val_label6.Size = New System.Drawing.Size(60, 12)
+        Me.maineme_chi_edu_school_val_label6.TabIndex = 13
+        Me.maineme_chi_edu_school_val_label6.Text = "教育費"
+        '
+        'maineme_chi_edu_all_val_label6
+        '
+        Me.maineme_chi_edu_all_val_label6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_6BindingSource, "all_val", True))
+        Me.maineme_chi_edu_all_val_label6.Location = New System.Drawing.Point(3, 17)
+        Me.maineme_chi_edu_all_val_label6.Name = "maineme_chi_edu_all_val_label6"
+        Me.maineme_chi_edu_all_val_label6.Size = New System.Drawing.Size(80, 12)
+        Me.maineme_chi_edu_all_val_label6.TabIndex = 14
+        '
+        'maineme_chi_edu_ele_school_val6
+        '
+        Me.maineme_chi_edu_ele_school_val6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_6BindingSource, "ele_school_val", True))
+        Me.maineme_chi_edu_ele_school_val6.Location = New System.Drawing.Point(180, 19)
+        Me.maineme_chi_edu_ele_school_val6.Name = "maineme_chi_edu_ele_school_val6"
+        Me.maineme_chi_edu_ele_school_val6.Size = New System.Drawing.Size(58, 19)
+        Me.maineme_chi_edu_ele_school_val6.TabIndex = 15
+        '
+        'maineme_chi_edu_high_school_val6
+        '
+        Me.maineme_chi_edu_high_school_val6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_6BindingSource, "high_school_val", True))
+        Me.maineme_chi_edu_high_school_val6.Location = New System.Drawing.Point(400, 19)
+        Me.maineme_chi_edu_high_school_val6.Name = "maineme_chi_edu_high_school_val6"
+        Me.maineme_chi_edu_high_school_val6.Size = New System.Drawing.Size(58, 19)
+        Me.maineme_chi_edu_high_school_val6.TabIndex = 16
+        '
         'maineme_chi_edu_college_school_val6
         '
         Me.maineme_chi_edu_college_school_val6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_6BindingSource, "univ_school_val", True))
@@ -2932,7 +3183,7 @@ Partial Class Form1
         '
         Me.subeme_house_datalist.AllowUserToResizeRows = False
         Me.subeme_house_datalist.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.subeme_house_datalist.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.subemehouse_rentchangemno_colum, Me.subemehouse_rent_colum, Me.subemehouse_housingcosts_colum, Me.subemehouse_mortgageremrate_colum, Me.subemehouse_realestateno_colum, Me.subemehouse_hhitemmno_colum, Me.subemehouse_scheyear_colum, Me.subemehouse_scheloc_colum, Me.subemehouse_buildtypemno1_colum, Me.subemehouse_buildtypemno2_colum, Me.subemehouse_scheval_colum, Me.subemehouse_downpayment_colum, Me.subemehouse_houserepmno_colum, Me.subemehouse_payyear_colum, Me.subemehouse_interestrate_colum, Me.subemehouse_whoaid_colum, Me.subemehouse_aidval_colum, Me.subemehouse_propertytax_colum, Me.subemehouse_parkingfees_colum, Me.subemehouse_commonexpenses_colum, Me.subemehouse_insurance_colum, Me.subemehouse_allvalue_colum, Me.subeme_house_val, Me.subeme_house_all_val, Me.IdDataGridViewTextBoxColumn22, Me.HousenoDataGridViewTextBoxColumn2, Me.subemehouse_family_no_colum, Me.subemehouse_fami_pat_no_colum, Me.subemehouse_emergency_pat_no_colum})
+        Me.subeme_house_datalist.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.subemehouse_rentchangemno_colum, Me.subemehouse_rent_colum, Me.subemehouse_housingcosts_colum, Me.subemehouse_mortgageremrate_colum, Me.subemehouse_realestateno_colum, Me.subemehouse_hhitemmno_colum, Me.subemehouse_scheyear_colum, Me.subemehouse_scheloc_colum, Me.subemehouse_buildtypemno1_colum, Me.subemehouse_buildtypemno2_colum, Me.subemehouse_scheval_colum, Me.subemehouse_downpayment_colum, Me.subemehouse_houserepmno_colum, Me.subemehouse_payyear_colum, Me.subemehouse_interestrate_colum, Me.subemehouse_whoaid_colum, Me.subemehouse_aidval_colum, Me.subemehouse_propertytax_colum, Me.subemehouse_parkingfees_colum, Me.subemehouse_commonexpenses_colum, Me.subemehouse_insurance_colum, Me.subemehouse_allvalue_colum, Me.subeme_house_val, Me.subeme_house_all_val, Me.IdDataGridViewTextBoxColumn22, Me.HousenoDataGridViewTextBoxColumn2, Me.subemehouse_family_no_colum, Me.subemehouse_fami_pat_no_colum, Me.subemehouse_emergency_pat_no_colum, Me.HctypemnoDataGridViewTextBoxColumn3, Me.AllexpensesDataGridViewTextBoxColumn2})
         Me.subeme_house_datalist.DataSource = Me.Emehousetbl1BindingSource
         Me.subeme_house_datalist.Location = New System.Drawing.Point(6, 48)
         Me.subeme_house_datalist.Name = "subeme_house_datalist"
@@ -3007,17 +3258,17 @@ Partial Class Form1
         Me.subemehouse_buildtypemno1_colum.DataSource = Me.Buildtypemst1BindingSource
         Me.subemehouse_buildtypemno1_colum.DataPropertyName = "build_type_mno1"
         Me.subemehouse_buildtypemno1_colum.DisplayMember = "build_type_name1"
-        Me.subemehouse_buildtypemno1_colum.HeaderText = "建物種類"
+        Me.subemehouse_buildtypemno1_colum.HeaderText = "建物種類１"
         Me.subemehouse_buildtypemno1_colum.Name = "subemehouse_buildtypemno1_colum"
         Me.subemehouse_buildtypemno1_colum.ValueMember = "build_type_name1"
-        Me.subemehouse_buildtypemno1_colum.Width = 66
+        Me.subemehouse_buildtypemno1_colum.Width = 78
         '
         'subemehouse_buildtypemno2_colum
         '
         Me.subemehouse_buildtypemno2_colum.DataSource = Me.Buildtypemst2BindingSource
         Me.subemehouse_buildtypemno2_colum.DataPropertyName = "build_type_mno2"
         Me.subemehouse_buildtypemno2_colum.DisplayMember = "build_type_name2"
-        Me.subemehouse_buildtypemno2_colum.HeaderText = "新築・中古"
+        Me.subemehouse_buildtypemno2_colum.HeaderText = "建物種類２"
         Me.subemehouse_buildtypemno2_colum.Name = "subemehouse_buildtypemno2_colum"
         Me.subemehouse_buildtypemno2_colum.ValueMember = "build_type_name2"
         Me.subemehouse_buildtypemno2_colum.Width = 78
@@ -3025,9 +3276,9 @@ Partial Class Form1
         'subemehouse_scheval_colum
         '
         Me.subemehouse_scheval_colum.DataPropertyName = "sche_val"
-        Me.subemehouse_scheval_colum.HeaderText = "予定額"
+        Me.subemehouse_scheval_colum.HeaderText = "予定価格"
         Me.subemehouse_scheval_colum.Name = "subemehouse_scheval_colum"
-        Me.subemehouse_scheval_colum.Width = 60
+        Me.subemehouse_scheval_colum.Width = 66
         '
         'subemehouse_downpayment_colum
         '
@@ -3105,7 +3356,7 @@ Partial Class Form1
         'subemehouse_allvalue_colum
         '
         Me.subemehouse_allvalue_colum.DataPropertyName = "all_val"
-        Me.subemehouse_allvalue_colum.HeaderText = "all_val"
+        Me.subemehouse_allvalue_colum.HeaderText = "総額"
         Me.subemehouse_allvalue_colum.Name = "subemehouse_allvalue_colum"
         Me.subemehouse_allvalue_colum.Width = 60
         '
@@ -3119,9 +3370,9 @@ Partial Class Form1
         'subeme_house_all_val
         '
         Me.subeme_house_all_val.DataPropertyName = "house_all_val"
-        Me.subeme_house_all_val.HeaderText = "合計"
+        Me.subeme_house_all_val.HeaderText = "住宅費合計"
         Me.subeme_house_all_val.Name = "subeme_house_all_val"
-        Me.subeme_house_all_val.Width = 60
+        Me.subeme_house_all_val.Width = 78
         '
         'IdDataGridViewTextBoxColumn22
         '
@@ -3157,6 +3408,20 @@ Partial Class Form1
         Me.subemehouse_emergency_pat_no_colum.HeaderText = "emergency_pat_no"
         Me.subemehouse_emergency_pat_no_colum.Name = "subemehouse_emergency_pat_no_colum"
         Me.subemehouse_emergency_pat_no_colum.Visible = False
+        '
+        'HctypemnoDataGridViewTextBoxColumn3
+        '
+        Me.HctypemnoDataGridViewTextBoxColumn3.DataPropertyName = "hc_type_mno"
+        Me.HctypemnoDataGridViewTextBoxColumn3.HeaderText = "住居形態"
+        Me.HctypemnoDataGridViewTextBoxColumn3.Name = "HctypemnoDataGridViewTextBoxColumn3"
+        Me.HctypemnoDataGridViewTextBoxColumn3.Visible = False
+        '
+        'AllexpensesDataGridViewTextBoxColumn2
+        '
+        Me.AllexpensesDataGridViewTextBoxColumn2.DataPropertyName = "all_expenses"
+        Me.AllexpensesDataGridViewTextBoxColumn2.HeaderText = "総額"
+        Me.AllexpensesDataGridViewTextBoxColumn2.Name = "AllexpensesDataGridViewTextBoxColumn2"
+        Me.AllexpensesDataGridViewTextBoxColumn2.Visible = False
         '
         'subeme_house_all_panel
         '
@@ -3253,44 +3518,44 @@ Partial Class Form1
         'subemedurablegoods_name_colum
         '
         Me.subemedurablegoods_name_colum.DataPropertyName = "durable_goods_name"
-        Me.subemedurablegoods_name_colum.HeaderText = "品目"
+        Me.subemedurablegoods_name_colum.HeaderText = "項目"
         Me.subemedurablegoods_name_colum.Name = "subemedurablegoods_name_colum"
         Me.subemedurablegoods_name_colum.Width = 60
         '
         'subemedurablegoods_buyschetime_colum
         '
         Me.subemedurablegoods_buyschetime_colum.DataPropertyName = "buy_sche_time"
-        Me.subemedurablegoods_buyschetime_colum.HeaderText = "購入予定"
+        Me.subemedurablegoods_buyschetime_colum.HeaderText = "購入予定年次"
         Me.subemedurablegoods_buyschetime_colum.Name = "subemedurablegoods_buyschetime_colum"
-        Me.subemedurablegoods_buyschetime_colum.Width = 66
+        Me.subemedurablegoods_buyschetime_colum.Width = 90
         '
         'subemedurablegoods_buybudget_colum
         '
         Me.subemedurablegoods_buybudget_colum.DataPropertyName = "buy_budget"
-        Me.subemedurablegoods_buybudget_colum.HeaderText = "予算"
+        Me.subemedurablegoods_buybudget_colum.HeaderText = "予算額"
         Me.subemedurablegoods_buybudget_colum.Name = "subemedurablegoods_buybudget_colum"
         Me.subemedurablegoods_buybudget_colum.Width = 60
         '
         'subemedurablegoods_constiming_colum
         '
         Me.subemedurablegoods_constiming_colum.DataPropertyName = "cons_timing"
-        Me.subemedurablegoods_constiming_colum.HeaderText = "買替周期"
+        Me.subemedurablegoods_constiming_colum.HeaderText = "購入時期"
         Me.subemedurablegoods_constiming_colum.Name = "subemedurablegoods_constiming_colum"
         Me.subemedurablegoods_constiming_colum.Width = 66
         '
         'subemedurablegoods_consendage_colum
         '
         Me.subemedurablegoods_consendage_colum.DataPropertyName = "cons_endage"
-        Me.subemedurablegoods_consendage_colum.HeaderText = "終了年齢"
+        Me.subemedurablegoods_consendage_colum.HeaderText = "継続終了年齢"
         Me.subemedurablegoods_consendage_colum.Name = "subemedurablegoods_consendage_colum"
-        Me.subemedurablegoods_consendage_colum.Width = 66
+        Me.subemedurablegoods_consendage_colum.Width = 90
         '
         'subemedurablegoods_allvalue_colum
         '
         Me.subemedurablegoods_allvalue_colum.DataPropertyName = "buy_val"
-        Me.subemedurablegoods_allvalue_colum.HeaderText = "合計"
+        Me.subemedurablegoods_allvalue_colum.HeaderText = "購入予算計"
         Me.subemedurablegoods_allvalue_colum.Name = "subemedurablegoods_allvalue_colum"
-        Me.subemedurablegoods_allvalue_colum.Width = 60
+        Me.subemedurablegoods_allvalue_colum.Width = 78
         '
         'IdDataGridViewTextBoxColumn36
         '
@@ -3429,44 +3694,44 @@ Partial Class Form1
         'subemeleisure_name_colum
         '
         Me.subemeleisure_name_colum.DataPropertyName = "leisure_name"
-        Me.subemeleisure_name_colum.HeaderText = "項目"
+        Me.subemeleisure_name_colum.HeaderText = "レジャー資金"
         Me.subemeleisure_name_colum.Name = "subemeleisure_name_colum"
-        Me.subemeleisure_name_colum.Width = 60
+        Me.subemeleisure_name_colum.Width = 90
         '
         'subemeleisure_buyschetime_colum
         '
         Me.subemeleisure_buyschetime_colum.DataPropertyName = "buy_sche_time"
-        Me.subemeleisure_buyschetime_colum.HeaderText = "購入予定"
+        Me.subemeleisure_buyschetime_colum.HeaderText = "購入予定年次"
         Me.subemeleisure_buyschetime_colum.Name = "subemeleisure_buyschetime_colum"
-        Me.subemeleisure_buyschetime_colum.Width = 66
+        Me.subemeleisure_buyschetime_colum.Width = 90
         '
         'subemeleisure_buybudget_colum
         '
         Me.subemeleisure_buybudget_colum.DataPropertyName = "buy_budget"
-        Me.subemeleisure_buybudget_colum.HeaderText = "予算"
+        Me.subemeleisure_buybudget_colum.HeaderText = "予算額"
         Me.subemeleisure_buybudget_colum.Name = "subemeleisure_buybudget_colum"
         Me.subemeleisure_buybudget_colum.Width = 60
         '
         'subemeleisure_constiming_colum
         '
         Me.subemeleisure_constiming_colum.DataPropertyName = "cons_timing"
-        Me.subemeleisure_constiming_colum.HeaderText = "買替周期"
+        Me.subemeleisure_constiming_colum.HeaderText = "購入時期"
         Me.subemeleisure_constiming_colum.Name = "subemeleisure_constiming_colum"
         Me.subemeleisure_constiming_colum.Width = 66
         '
         'subemeleisure_consendage_colum
         '
         Me.subemeleisure_consendage_colum.DataPropertyName = "cons_endage"
-        Me.subemeleisure_consendage_colum.HeaderText = "終了年齢"
+        Me.subemeleisure_consendage_colum.HeaderText = "継続終了年齢"
         Me.subemeleisure_consendage_colum.Name = "subemeleisure_consendage_colum"
-        Me.subemeleisure_consendage_colum.Width = 66
+        Me.subemeleisure_consendage_colum.Width = 90
         '
         'subemeleisure_allvalue_colum
         '
         Me.subemeleisure_allvalue_colum.DataPropertyName = "buy_val"
-        Me.subemeleisure_allvalue_colum.HeaderText = "合計"
+        Me.subemeleisure_allvalue_colum.HeaderText = "購入予算計"
         Me.subemeleisure_allvalue_colum.Name = "subemeleisure_allvalue_colum"
-        Me.subemeleisure_allvalue_colum.Width = 60
+        Me.subemeleisure_allvalue_colum.Width = 78
         '
         'IdDataGridViewTextBoxColumn30
         '
@@ -7972,7 +8237,7 @@ Partial Class Form1
         '
         Me.maininc_house_datalist.AllowUserToResizeRows = False
         Me.maininc_house_datalist.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.maininc_house_datalist.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.maininchouse_rentchangemno_colum, Me.maininchouse_rent_colum, Me.maininchouse_housingcosts_colum, Me.maininchouse_mortgageremrate_colum, Me.maininchouse_realestateno_colum, Me.maininchouse_hhitemmno_colum, Me.maininchouse_scheyear_colum, Me.maininchouse_scheloc_colum, Me.maininchouse_buildtypemno1_colum, Me.maininchouse_buildtypemno2_colum, Me.maininchouse_scheval_colum, Me.maininchouse_downpayment_colum, Me.maininchouse_houserepmno_colum, Me.maininchouse_payyear_colum, Me.maininchouse_interestrate_colum, Me.maininchouse_whoaid_colum, Me.maininchouse_aidval_colum, Me.maininchouse_propertytax_colum, Me.maininchouse_parkingfees_colum, Me.maininchouse_commonexpenses_colum, Me.maininchouse_insurance_colum, Me.maininchouse_allvalue_colum, Me.house_val, Me.house_all_val, Me.IdDataGridViewTextBoxColumn27, Me.HousenoDataGridViewTextBoxColumn3, Me.maininchouse_family_no_colum, Me.maininchouse_fami_pat_no_colum, Me.maininchouse_emergency_pat_no_colum})
+        Me.maininc_house_datalist.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.maininchouse_rentchangemno_colum, Me.maininchouse_rent_colum, Me.maininchouse_housingcosts_colum, Me.maininchouse_mortgageremrate_colum, Me.maininchouse_realestateno_colum, Me.maininchouse_hhitemmno_colum, Me.maininchouse_scheyear_colum, Me.maininchouse_scheloc_colum, Me.maininchouse_buildtypemno1_colum, Me.maininchouse_buildtypemno2_colum, Me.maininchouse_scheval_colum, Me.maininchouse_downpayment_colum, Me.maininchouse_houserepmno_colum, Me.maininchouse_payyear_colum, Me.maininchouse_interestrate_colum, Me.maininchouse_whoaid_colum, Me.maininchouse_aidval_colum, Me.maininchouse_propertytax_colum, Me.maininchouse_parkingfees_colum, Me.maininchouse_commonexpenses_colum, Me.maininchouse_insurance_colum, Me.maininchouse_allvalue_colum, Me.house_val, Me.house_all_val, Me.IdDataGridViewTextBoxColumn27, Me.HousenoDataGridViewTextBoxColumn3, Me.maininchouse_family_no_colum, Me.maininchouse_fami_pat_no_colum, Me.maininchouse_emergency_pat_no_colum, Me.HctypemnoDataGridViewTextBoxColumn2, Me.AllexpensesDataGridViewTextBoxColumn1})
         Me.maininc_house_datalist.DataSource = Me.Emehousetbl2BindingSource
         Me.maininc_house_datalist.Location = New System.Drawing.Point(6, 48)
         Me.maininc_house_datalist.Name = "maininc_house_datalist"
@@ -8047,17 +8312,17 @@ Partial Class Form1
         Me.maininchouse_buildtypemno1_colum.DataSource = Me.Buildtypemst1BindingSource
         Me.maininchouse_buildtypemno1_colum.DataPropertyName = "build_type_mno1"
         Me.maininchouse_buildtypemno1_colum.DisplayMember = "build_type_name1"
-        Me.maininchouse_buildtypemno1_colum.HeaderText = "建物種類"
+        Me.maininchouse_buildtypemno1_colum.HeaderText = "建物種類１"
         Me.maininchouse_buildtypemno1_colum.Name = "maininchouse_buildtypemno1_colum"
         Me.maininchouse_buildtypemno1_colum.ValueMember = "build_type_name1"
-        Me.maininchouse_buildtypemno1_colum.Width = 66
+        Me.maininchouse_buildtypemno1_colum.Width = 78
         '
         'maininchouse_buildtypemno2_colum
         '
         Me.maininchouse_buildtypemno2_colum.DataSource = Me.Buildtypemst2BindingSource
         Me.maininchouse_buildtypemno2_colum.DataPropertyName = "build_type_mno2"
         Me.maininchouse_buildtypemno2_colum.DisplayMember = "build_type_name2"
-        Me.maininchouse_buildtypemno2_colum.HeaderText = "新築・中古"
+        Me.maininchouse_buildtypemno2_colum.HeaderText = "建物種類２"
         Me.maininchouse_buildtypemno2_colum.Name = "maininchouse_buildtypemno2_colum"
         Me.maininchouse_buildtypemno2_colum.ValueMember = "build_type_name2"
         Me.maininchouse_buildtypemno2_colum.Width = 78
@@ -8065,9 +8330,9 @@ Partial Class Form1
         'maininchouse_scheval_colum
         '
         Me.maininchouse_scheval_colum.DataPropertyName = "sche_val"
-        Me.maininchouse_scheval_colum.HeaderText = "予定額"
+        Me.maininchouse_scheval_colum.HeaderText = "予定価格"
         Me.maininchouse_scheval_colum.Name = "maininchouse_scheval_colum"
-        Me.maininchouse_scheval_colum.Width = 60
+        Me.maininchouse_scheval_colum.Width = 66
         '
         'maininchouse_downpayment_colum
         '
@@ -8145,7 +8410,7 @@ Partial Class Form1
         'maininchouse_allvalue_colum
         '
         Me.maininchouse_allvalue_colum.DataPropertyName = "all_val"
-        Me.maininchouse_allvalue_colum.HeaderText = "all_val"
+        Me.maininchouse_allvalue_colum.HeaderText = "総額"
         Me.maininchouse_allvalue_colum.Name = "maininchouse_allvalue_colum"
         Me.maininchouse_allvalue_colum.Width = 60
         '
@@ -8159,9 +8424,9 @@ Partial Class Form1
         'house_all_val
         '
         Me.house_all_val.DataPropertyName = "house_all_val"
-        Me.house_all_val.HeaderText = "合計"
+        Me.house_all_val.HeaderText = "住宅費合計"
         Me.house_all_val.Name = "house_all_val"
-        Me.house_all_val.Width = 60
+        Me.house_all_val.Width = 78
         '
         'IdDataGridViewTextBoxColumn27
         '
@@ -8197,6 +8462,20 @@ Partial Class Form1
         Me.maininchouse_emergency_pat_no_colum.HeaderText = "emergency_pat_no"
         Me.maininchouse_emergency_pat_no_colum.Name = "maininchouse_emergency_pat_no_colum"
         Me.maininchouse_emergency_pat_no_colum.Visible = False
+        '
+        'HctypemnoDataGridViewTextBoxColumn2
+        '
+        Me.HctypemnoDataGridViewTextBoxColumn2.DataPropertyName = "hc_type_mno"
+        Me.HctypemnoDataGridViewTextBoxColumn2.HeaderText = "住居形態"
+        Me.HctypemnoDataGridViewTextBoxColumn2.Name = "HctypemnoDataGridViewTextBoxColumn2"
+        Me.HctypemnoDataGridViewTextBoxColumn2.Visible = False
+        '
+        'AllexpensesDataGridViewTextBoxColumn1
+        '
+        Me.AllexpensesDataGridViewTextBoxColumn1.DataPropertyName = "all_expenses"
+        Me.AllexpensesDataGridViewTextBoxColumn1.HeaderText = "総額"
+        Me.AllexpensesDataGridViewTextBoxColumn1.Name = "AllexpensesDataGridViewTextBoxColumn1"
+        Me.AllexpensesDataGridViewTextBoxColumn1.Visible = False
         '
         'maininc_house_all_panel
         '
@@ -8293,44 +8572,44 @@ Partial Class Form1
         'mainincdurablegoods_name_colum
         '
         Me.mainincdurablegoods_name_colum.DataPropertyName = "durable_goods_name"
-        Me.mainincdurablegoods_name_colum.HeaderText = "品目"
+        Me.mainincdurablegoods_name_colum.HeaderText = "項目"
         Me.mainincdurablegoods_name_colum.Name = "mainincdurablegoods_name_colum"
         Me.mainincdurablegoods_name_colum.Width = 60
         '
         'mainincdurablegoods_buyschetime_colum
         '
         Me.mainincdurablegoods_buyschetime_colum.DataPropertyName = "buy_sche_time"
-        Me.mainincdurablegoods_buyschetime_colum.HeaderText = "購入予定"
+        Me.mainincdurablegoods_buyschetime_colum.HeaderText = "購入予定年次"
         Me.mainincdurablegoods_buyschetime_colum.Name = "mainincdurablegoods_buyschetime_colum"
-        Me.mainincdurablegoods_buyschetime_colum.Width = 66
+        Me.mainincdurablegoods_buyschetime_colum.Width = 90
         '
         'mainincdurablegoods_buybudget_colum
         '
         Me.mainincdurablegoods_buybudget_colum.DataPropertyName = "buy_budget"
-        Me.mainincdurablegoods_buybudget_colum.HeaderText = "予算"
+        Me.mainincdurablegoods_buybudget_colum.HeaderText = "予算額"
         Me.mainincdurablegoods_buybudget_colum.Name = "mainincdurablegoods_buybudget_colum"
         Me.mainincdurablegoods_buybudget_colum.Width = 60
         '
         'mainincdurablegoods_constiming_colum
         '
         Me.mainincdurablegoods_constiming_colum.DataPropertyName = "cons_timing"
-        Me.mainincdurablegoods_constiming_colum.HeaderText = "買替周期"
+        Me.mainincdurablegoods_constiming_colum.HeaderText = "購入時期"
         Me.mainincdurablegoods_constiming_colum.Name = "mainincdurablegoods_constiming_colum"
         Me.mainincdurablegoods_constiming_colum.Width = 66
         '
         'mainincdurablegoods_consendage_colum
         '
         Me.mainincdurablegoods_consendage_colum.DataPropertyName = "cons_endage"
-        Me.mainincdurablegoods_consendage_colum.HeaderText = "終了年齢"
+        Me.mainincdurablegoods_consendage_colum.HeaderText = "継続終了年齢"
         Me.mainincdurablegoods_consendage_colum.Name = "mainincdurablegoods_consendage_colum"
-        Me.mainincdurablegoods_consendage_colum.Width = 66
+        Me.mainincdurablegoods_consendage_colum.Width = 90
         '
         'mainincdurablegoods_allvalue_colum
         '
         Me.mainincdurablegoods_allvalue_colum.DataPropertyName = "buy_val"
-        Me.mainincdurablegoods_allvalue_colum.HeaderText = "合計"
+        Me.mainincdurablegoods_allvalue_colum.HeaderText = "購入予算計"
         Me.mainincdurablegoods_allvalue_colum.Name = "mainincdurablegoods_allvalue_colum"
-        Me.mainincdurablegoods_allvalue_colum.Width = 60
+        Me.mainincdurablegoods_allvalue_colum.Width = 78
         '
         'IdDataGridViewTextBoxColumn37
         '
@@ -8469,44 +8748,44 @@ Partial Class Form1
         'mainincleisure_name_colum
         '
         Me.mainincleisure_name_colum.DataPropertyName = "leisure_name"
-        Me.mainincleisure_name_colum.HeaderText = "項目"
+        Me.mainincleisure_name_colum.HeaderText = "レジャー資金"
         Me.mainincleisure_name_colum.Name = "mainincleisure_name_colum"
-        Me.mainincleisure_name_colum.Width = 60
+        Me.mainincleisure_name_colum.Width = 90
         '
         'mainincleisure_buyschetime_colum
         '
         Me.mainincleisure_buyschetime_colum.DataPropertyName = "buy_sche_time"
-        Me.mainincleisure_buyschetime_colum.HeaderText = "購入予定"
+        Me.mainincleisure_buyschetime_colum.HeaderText = "購入予定年次"
         Me.mainincleisure_buyschetime_colum.Name = "mainincleisure_buyschetime_colum"
-        Me.mainincleisure_buyschetime_colum.Width = 66
+        Me.mainincleisure_buyschetime_colum.Width = 90
         '
         'mainincleisure_buybudget_colum
         '
         Me.mainincleisure_buybudget_colum.DataPropertyName = "buy_budget"
-        Me.mainincleisure_buybudget_colum.HeaderText = "予算"
+        Me.mainincleisure_buybudget_colum.HeaderText = "予算額"
         Me.mainincleisure_buybudget_colum.Name = "mainincleisure_buybudget_colum"
         Me.mainincleisure_buybudget_colum.Width = 60
         '
         'mainincleisure_constiming_colum
         '
         Me.mainincleisure_constiming_colum.DataPropertyName = "cons_timing"
-        Me.mainincleisure_constiming_colum.HeaderText = "買替周期"
+        Me.mainincleisure_constiming_colum.HeaderText = "購入時期"
         Me.mainincleisure_constiming_colum.Name = "mainincleisure_constiming_colum"
         Me.mainincleisure_constiming_colum.Width = 66
         '
         'mainincleisure_consendage_colum
         '
         Me.mainincleisure_consendage_colum.DataPropertyName = "cons_endage"
-        Me.mainincleisure_consendage_colum.HeaderText = "終了年齢"
+        Me.mainincleisure_consendage_colum.HeaderText = "継続終了年齢"
         Me.mainincleisure_consendage_colum.Name = "mainincleisure_consendage_colum"
-        Me.mainincleisure_consendage_colum.Width = 66
+        Me.mainincleisure_consendage_colum.Width = 90
         '
         'mainincleisure_allvalue_colum
         '
         Me.mainincleisure_allvalue_colum.DataPropertyName = "buy_val"
-        Me.mainincleisure_allvalue_colum.HeaderText = "合計"
+        Me.mainincleisure_allvalue_colum.HeaderText = "購入予算計"
         Me.mainincleisure_allvalue_colum.Name = "mainincleisure_allvalue_colum"
-        Me.mainincleisure_allvalue_colum.Width = 60
+        Me.mainincleisure_allvalue_colum.Width = 78
         '
         'IdDataGridViewTextBoxColumn35
         '
@@ -9026,274 +9305,6 @@ Partial Class Form1
         Me.maininc_chi_edu7.Name = "maininc_chi_edu7"
         Me.maininc_chi_edu7.Size = New System.Drawing.Size(951, 124)
         Me.maininc_chi_edu7.TabIndex = 2
-        '
-        'maininc_chi_edu_grade_label7
-        '
-        Me.maininc_chi_edu_grade_label7.AutoSize = True
-        Me.maininc_chi_edu_grade_label7.Location = New System.Drawing.Point(413, 8)
-        Me.maininc_chi_edu_grade_label7.Name = "maininc_chi_edu_grade_label7"
-        Me.maininc_chi_edu_grade_label7.Size = New System.Drawing.Size(30, 12)
-        Me.maininc_chi_edu_grade_label7.TabIndex = 0
-        Me.maininc_chi_edu_grade_label7.Text = "年生"
-        '
-        'maininc_chi_edu_year_label7
-        '
-        Me.maininc_chi_edu_year_label7.AutoSize = True
-        Me.maininc_chi_edu_year_label7.Location = New System.Drawing.Point(351, 8)
-        Me.maininc_chi_edu_year_label7.Name = "maininc_chi_edu_year_label7"
-        Me.maininc_chi_edu_year_label7.Size = New System.Drawing.Size(30, 12)
-        Me.maininc_chi_edu_year_label7.TabIndex = 1
-        Me.maininc_chi_edu_year_label7.Text = "学年"
-        '
-        'maininc_chi_edu_year_text7
-        '
-        Me.maininc_chi_edu_year_text7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_7BindingSource, "sch_status_grade", True))
-        Me.maininc_chi_edu_year_text7.Location = New System.Drawing.Point(387, 8)
-        Me.maininc_chi_edu_year_text7.Name = "maininc_chi_edu_year_text7"
-        Me.maininc_chi_edu_year_text7.Size = New System.Drawing.Size(20, 12)
-        Me.maininc_chi_edu_year_text7.TabIndex = 2
-        '
-        'maininc_chi_edu_status_label7
-        '
-        Me.maininc_chi_edu_status_label7.AutoSize = True
-        Me.maininc_chi_edu_status_label7.Location = New System.Drawing.Point(229, 8)
-        Me.maininc_chi_edu_status_label7.Name = "maininc_chi_edu_status_label7"
-        Me.maininc_chi_edu_status_label7.Size = New System.Drawing.Size(50, 12)
-        Me.maininc_chi_edu_status_label7.TabIndex = 3
-        Me.maininc_chi_edu_status_label7.Text = "就学状況"
-        '
-        'maininc_chi_edu_status_combo7
-        '
-        Me.maininc_chi_edu_status_combo7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_7BindingSource, "sch_status_mno", True))
-        Me.maininc_chi_edu_status_combo7.Location = New System.Drawing.Point(285, 8)
-        Me.maininc_chi_edu_status_combo7.Name = "maininc_chi_edu_status_combo7"
-        Me.maininc_chi_edu_status_combo7.Size = New System.Drawing.Size(60, 12)
-        Me.maininc_chi_edu_status_combo7.TabIndex = 4
-        '
-        'maininc_chi_edu_fs_age_label7
-        '
-        Me.maininc_chi_edu_fs_age_label7.AutoSize = True
-        Me.maininc_chi_edu_fs_age_label7.Location = New System.Drawing.Point(183, 8)
-        Me.maininc_chi_edu_fs_age_label7.Name = "maininc_chi_edu_fs_age_label7"
-        Me.maininc_chi_edu_fs_age_label7.Size = New System.Drawing.Size(40, 12)
-        Me.maininc_chi_edu_fs_age_label7.TabIndex = 5
-        '
-        'maininc_chi_edu_age_label7
-        '
-        Me.maininc_chi_edu_age_label7.AutoSize = True
-        Me.maininc_chi_edu_age_label7.Location = New System.Drawing.Point(147, 8)
-        Me.maininc_chi_edu_age_label7.Name = "maininc_chi_edu_age_label7"
-        Me.maininc_chi_edu_age_label7.Size = New System.Drawing.Size(30, 12)
-        Me.maininc_chi_edu_age_label7.TabIndex = 6
-        Me.maininc_chi_edu_age_label7.Text = "年齢"
-        '
-        'maininc_chi_edu_fsno_label7
-        '
-        Me.maininc_chi_edu_fsno_label7.AutoSize = True
-        Me.maininc_chi_edu_fsno_label7.Location = New System.Drawing.Point(5, 8)
-        Me.maininc_chi_edu_fsno_label7.Name = "maininc_chi_edu_fsno_label7"
-        Me.maininc_chi_edu_fsno_label7.Size = New System.Drawing.Size(40, 12)
-        Me.maininc_chi_edu_fsno_label7.TabIndex = 7
-        Me.maininc_chi_edu_fsno_label7.Text = "お子様"
-        '
-        'maininc_chi_edu_fsno_text7
-        '
-        Me.maininc_chi_edu_fsno_text7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_7BindingSource, "child_edu_fs_no", True))
-        Me.maininc_chi_edu_fsno_text7.Location = New System.Drawing.Point(51, 8)
-        Me.maininc_chi_edu_fsno_text7.Name = "maininc_chi_edu_fsno_text7"
-        Me.maininc_chi_edu_fsno_text7.Size = New System.Drawing.Size(90, 12)
-        Me.maininc_chi_edu_fsno_text7.TabIndex = 8
-        '
-        'maininc_chi_edu_school_val_panel7
-        '
-        Me.maininc_chi_edu_school_val_panel7.Controls.Add(Me.maininc_chi_edu_kind_school_val7)
-        Me.maininc_chi_edu_school_val_panel7.Controls.Add(Me.maininc_chi_edu_colleges_val_label7)
-        Me.maininc_chi_edu_school_val_panel7.Controls.Add(Me.maininc_chi_edu_college_val_det_btn7)
-        Me.maininc_chi_edu_school_val_panel7.Controls.Add(Me.maininc_chi_edu_college_val_label7)
-        Me.maininc_chi_edu_school_val_panel7.Controls.Add(Me.maininc_chi_edu_high_val_det_btn7)
-        Me.maininc_chi_edu_school_val_panel7.Controls.Add(Me.maininc_chi_edu_high_val_label7)
-        Me.maininc_chi_edu_school_val_panel7.Controls.Add(Me.maininc_chi_edu_mid_val_det_btn7)
-        Me.maininc_chi_edu_school_val_panel7.Controls.Add(Me.maininc_chi_edu_mid_val_label7)
-        Me.maininc_chi_edu_school_val_panel7.Controls.Add(Me.maininc_chi_edu_ele_val_det_btn7)
-        Me.maininc_chi_edu_school_val_panel7.Controls.Add(Me.maininc_chi_edu_ele_val_label7)
-        Me.maininc_chi_edu_school_val_panel7.Controls.Add(Me.maininc_chi_edu_kind_val_det_btn7)
-        Me.maininc_chi_edu_school_val_panel7.Controls.Add(Me.maininc_chi_edu_kind_val_label7)
-        Me.maininc_chi_edu_school_val_panel7.Controls.Add(Me.maininc_chi_edu_school_val_label7)
-        Me.maininc_chi_edu_school_val_panel7.Controls.Add(Me.maininc_chi_edu_all_val_label7)
-        Me.maininc_chi_edu_school_val_panel7.Controls.Add(Me.maininc_chi_edu_ele_school_val7)
-        Me.maininc_chi_edu_school_val_panel7.Controls.Add(Me.maininc_chi_edu_mid_school_val7)
-        Me.maininc_chi_edu_school_val_panel7.Controls.Add(Me.maininc_chi_edu_high_school_val7)
-        Me.maininc_chi_edu_school_val_panel7.Controls.Add(Me.maininc_chi_edu_college_school_val7)
-        Me.maininc_chi_edu_school_val_panel7.Controls.Add(Me.maininc_chi_edu_school_test_val_btn7)
-        Me.maininc_chi_edu_school_val_panel7.Location = New System.Drawing.Point(3, 74)
-        Me.maininc_chi_edu_school_val_panel7.Name = "maininc_chi_edu_school_val_panel7"
-        Me.maininc_chi_edu_school_val_panel7.Size = New System.Drawing.Size(845, 46)
-        Me.maininc_chi_edu_school_val_panel7.TabIndex = 9
-        '
-        'maininc_chi_edu_kind_school_val7
-        '
-        Me.maininc_chi_edu_kind_school_val7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_7BindingSource, "kind_school_val", True))
-        Me.maininc_chi_edu_kind_school_val7.Location = New System.Drawing.Point(70, 19)
-        Me.maininc_chi_edu_kind_school_val7.Name = "maininc_chi_edu_kind_school_val7"
-        Me.maininc_chi_edu_kind_school_val7.Size = New System.Drawing.Size(58, 19)
-        Me.maininc_chi_edu_kind_school_val7.TabIndex = 0
-        '
-        'maininc_chi_edu_colleges_val_label7
-        '
-        Me.maininc_chi_edu_colleges_val_label7.AutoSize = True
-        Me.maininc_chi_edu_colleges_val_label7.Location = New System.Drawing.Point(620, 3)
-        Me.maininc_chi_edu_colleges_val_label7.Name = "maininc_chi_edu_colleges_val_label7"
-        Me.maininc_chi_edu_colleges_val_label7.Size = New System.Drawing.Size(100, 12)
-        Me.maininc_chi_edu_colleges_val_label7.TabIndex = 1
-        Me.maininc_chi_edu_colleges_val_label7.Text = "大学等"
-        '
-        'maininc_chi_edu_college_val_det_btn7
-        '
-        Me.maininc_chi_edu_college_val_det_btn7.Location = New System.Drawing.Point(570, 18)
-        Me.maininc_chi_edu_college_val_det_btn7.Name = "maininc_chi_edu_college_val_det_btn7"
-        Me.maininc_chi_edu_college_val_det_btn7.Size = New System.Drawing.Size(40, 21)
-        Me.maininc_chi_edu_college_val_det_btn7.TabIndex = 2
-        Me.maininc_chi_edu_college_val_det_btn7.Text = "詳細"
-        Me.maininc_chi_edu_college_val_det_btn7.UseVisualStyleBackColor = True
-        '
-        'maininc_chi_edu_college_val_label7
-        '
-        Me.maininc_chi_edu_college_val_label7.AutoSize = True
-        Me.maininc_chi_edu_college_val_label7.Location = New System.Drawing.Point(510, 3)
-        Me.maininc_chi_edu_college_val_label7.Name = "maininc_chi_edu_college_val_label7"
-        Me.maininc_chi_edu_college_val_label7.Size = New System.Drawing.Size(100, 12)
-        Me.maininc_chi_edu_college_val_label7.TabIndex = 3
-        Me.maininc_chi_edu_college_val_label7.Text = "大学"
-        '
-        'maininc_chi_edu_high_val_det_btn7
-        '
-        Me.maininc_chi_edu_high_val_det_btn7.Location = New System.Drawing.Point(460, 18)
-        Me.maininc_chi_edu_high_val_det_btn7.Name = "maininc_chi_edu_high_val_det_btn7"
-        Me.maininc_chi_edu_high_val_det_btn7.Size = New System.Drawing.Size(40, 21)
-        Me.maininc_chi_edu_high_val_det_btn7.TabIndex = 4
-        Me.maininc_chi_edu_high_val_det_btn7.Text = "詳細"
-        Me.maininc_chi_edu_high_val_det_btn7.UseVisualStyleBackColor = True
-        '
-        'maininc_chi_edu_high_val_label7
-        '
-        Me.maininc_chi_edu_high_val_label7.AutoSize = True
-        Me.maininc_chi_edu_high_val_label7.Location = New System.Drawing.Point(400, 3)
-        Me.maininc_chi_edu_high_val_label7.Name = "maininc_chi_edu_high_val_label7"
-        Me.maininc_chi_edu_high_val_label7.Size = New System.Drawing.Size(100, 12)
-        Me.maininc_chi_edu_high_val_label7.TabIndex = 5
-        Me.maininc_chi_edu_high_val_label7.Text = "高校"
-        '
-        'maininc_chi_edu_mid_val_det_btn7
-        '
-        Me.maininc_chi_edu_mid_val_det_btn7.Location = New System.Drawing.Point(350, 18)
-        Me.maininc_chi_edu_mid_val_det_btn7.Name = "maininc_chi_edu_mid_val_det_btn7"
-        Me.maininc_chi_edu_mid_val_det_btn7.Size = New System.Drawing.Size(40, 21)
-        Me.maininc_chi_edu_mid_val_det_btn7.TabIndex = 6
-        Me.maininc_chi_edu_mid_val_det_btn7.Text = "詳細"
-        Me.maininc_chi_edu_mid_val_det_btn7.UseVisualStyleBackColor = True
-        '
-        'maininc_chi_edu_mid_val_label7
-        '
-        Me.maininc_chi_edu_mid_val_label7.AutoSize = True
-        Me.maininc_chi_edu_mid_val_label7.Location = New System.Drawing.Point(290, 3)
-        Me.maininc_chi_edu_mid_val_label7.Name = "maininc_chi_edu_mid_val_label7"
-        Me.maininc_chi_edu_mid_val_label7.Size = New System.Drawing.Size(100, 12)
-        Me.maininc_chi_edu_mid_val_label7.TabIndex = 7
-        Me.maininc_chi_edu_mid_val_label7.Text = "中学校"
-        '
-        'maininc_chi_edu_ele_val_det_btn7
-        '
-        Me.maininc_chi_edu_ele_val_det_btn7.Location = New System.Drawing.Point(240, 18)
-        Me.maininc_chi_edu_ele_val_det_btn7.Name = "maininc_chi_edu_ele_val_det_btn7"
-        Me.maininc_chi_edu_ele_val_det_btn7.Size = New System.Drawing.Size(40, 21)
-        Me.maininc_chi_edu_ele_val_det_btn7.TabIndex = 8
-        Me.maininc_chi_edu_ele_val_det_btn7.Text = "詳細"
-        Me.maininc_chi_edu_ele_val_det_btn7.UseVisualStyleBackColor = True
-        '
-        'maininc_chi_edu_ele_val_label7
-        '
-        Me.maininc_chi_edu_ele_val_label7.AutoSize = True
-        Me.maininc_chi_edu_ele_val_label7.Location = New System.Drawing.Point(180, 3)
-        Me.maininc_chi_edu_ele_val_label7.Name = "maininc_chi_edu_ele_val_label7"
-        Me.maininc_chi_edu_ele_val_label7.Size = New System.Drawing.Size(100, 12)
-        Me.maininc_chi_edu_ele_val_label7.TabIndex = 9
-        Me.maininc_chi_edu_ele_val_label7.Text = "小学校"
-        '
-        'maininc_chi_edu_kind_val_det_btn7
-        '
-        Me.maininc_chi_edu_kind_val_det_btn7.Location = New System.Drawing.Point(130, 18)
-        Me.maininc_chi_edu_kind_val_det_btn7.Name = "maininc_chi_edu_kind_val_det_btn7"
-        Me.maininc_chi_edu_kind_val_det_btn7.Size = New System.Drawing.Size(40, 21)
-        Me.maininc_chi_edu_kind_val_det_btn7.TabIndex = 10
-        Me.maininc_chi_edu_kind_val_det_btn7.Text = "詳細"
-        Me.maininc_chi_edu_kind_val_det_btn7.UseVisualStyleBackColor = True
-        '
-        'maininc_chi_edu_kind_val_label7
-        '
-        Me.maininc_chi_edu_kind_val_label7.AutoSize = True
-        Me.maininc_chi_edu_kind_val_label7.Location = New System.Drawing.Point(70, 3)
-        Me.maininc_chi_edu_kind_val_label7.Name = "maininc_chi_edu_kind_val_label7"
-        Me.maininc_chi_edu_kind_val_label7.Size = New System.Drawing.Size(100, 12)
-        Me.maininc_chi_edu_kind_val_label7.TabIndex = 11
-        Me.maininc_chi_edu_kind_val_label7.Text = "幼稚園"
-        '
-        'maininc_chi_edu_school_val_label7
-        '
-        Me.maininc_chi_edu_school_val_label7.AutoSize = True
-        Me.maininc_chi_edu_school_val_label7.Location = New System.Drawing.Point(5, 24)
-        Me.maininc_chi_edu_school_val_label7.Name = "maininc_chi_edu_school_val_label7"
-        Me.maininc_chi_edu_school_val_label7.Size = New System.Drawing.Size(60, 12)
-        Me.maininc_chi_edu_school_val_label7.TabIndex = 12
-        Me.maininc_chi_edu_school_val_label7.Text = "教育費"
-        '
-        'maininc_chi_edu_all_val_label7
-        '
-        Me.maininc_chi_edu_all_val_label7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_7BindingSource, "all_val", True))
-        Me.maininc_chi_edu_all_val_label7.Location = New System.Drawing.Point(3, 17)
-        Me.maininc_chi_edu_all_val_label7.Name = "maininc_chi_edu_all_val_label7"
-        Me.maininc_chi_edu_all_val_label7.Size = New System.Drawing.Size(80, 12)
-        Me.maininc_chi_edu_all_val_label7.TabIndex = 13
-        '
-        'maininc_chi_edu_ele_school_val7
-        '
-        Me.maininc_chi_edu_ele_school_val7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_7BindingSource, "ele_school_val", True))
-        Me.maininc_chi_edu_ele_school_val7.Location = New System.Drawing.Point(180, 19)
-        Me.maininc_chi_edu_ele_school_val7.Name = "maininc_chi_edu_ele_school_val7"
-        Me.maininc_chi_edu_ele_school_val7.Size = New System.Drawing.Size(58, 19)
-        Me.maininc_chi_edu_ele_school_val7.TabIndex = 14
-        '
-        'maininc_chi_edu_mid_school_val7
-        '
-        Me.maininc_chi_edu_mid_school_val7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_7BindingSource, "mid_school_val", True))
-        Me.maininc_chi_edu_mid_school_val7.Location = New System.Drawing.Point(290, 19)
-        Me.maininc_chi_edu_mid_school_val7.Name = "maininc_chi_edu_mid_school_val7"
-        Me.maininc_chi_edu_mid_school_val7.Size = New System.Drawing.Size(58, 19)
-        Me.maininc_chi_edu_mid_school_val7.TabIndex = 15
-        '
-        'maininc_chi_edu_high_school_val7
-        '
-        Me.maininc_chi_edu_high_school_val7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_7BindingSource, "high_school_val", True))
-        Me.maininc_chi_edu_high_school_val7.Location = New System.Drawing.Point(400, 19)
-        Me.maininc_chi_edu_high_school_val7.Name = "maininc_chi_edu_high_school_val7"
-        Me.maininc_chi_edu_high_school_val7.Size = New System.Drawing.Size(58, 19)
-        Me.maininc_chi_edu_high_school_val7.TabIndex = 16
-        '
-        'maininc_chi_edu_college_school_val7
-        '
-        Me.maininc_chi_edu_college_school_val7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_7BindingSource, "univ_school_val", True))
-        Me.maininc_chi_edu_college_school_val7.Location = New System.Drawing.Point(510, 19)
-        Me.maininc_chi_edu_college_school_val7.Name = "maininc_chi_edu_college_school_val7"
-        Me.maininc_chi_edu_college_school_val7.Size = New System.Drawing.Size(58, 19)
-        Me.maininc_chi_edu_college_school_val7.TabIndex = 17
-        '
-        'maininc_chi_edu_school_test_val_btn7
-        '
-        Me.maininc_chi_edu_school_test_val_btn7.Location = New System.Drawing.Point(620, 17)
-        Me.maininc_chi_edu_school_test_val_btn7.Name = "maininc_chi_edu_school_test_val_btn7"
-        Me.maininc_chi_edu_school_test_val_btn7.Size = New System.Drawing.Size(100, 23)
-        Me.maininc_chi_edu_school_test_val_btn7.TabIndex = 18
-        Me.maininc_chi_edu_school_test_val_btn7.Text = "教育費参考資料"
-        Me.maininc_chi_edu_school_test_val_btn7.UseVisualStyleBackColor = True
     End Sub
 
 End Class

@@ -7,6 +7,274 @@ Partial Class Form1
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponentPart4()
         '
+        'maininc_chi_edu_grade_label7
+        '
+        Me.maininc_chi_edu_grade_label7.AutoSize = True
+        Me.maininc_chi_edu_grade_label7.Location = New System.Drawing.Point(413, 8)
+        Me.maininc_chi_edu_grade_label7.Name = "maininc_chi_edu_grade_label7"
+        Me.maininc_chi_edu_grade_label7.Size = New System.Drawing.Size(30, 12)
+        Me.maininc_chi_edu_grade_label7.TabIndex = 0
+        Me.maininc_chi_edu_grade_label7.Text = "年生"
+        '
+        'maininc_chi_edu_year_label7
+        '
+        Me.maininc_chi_edu_year_label7.AutoSize = True
+        Me.maininc_chi_edu_year_label7.Location = New System.Drawing.Point(351, 8)
+        Me.maininc_chi_edu_year_label7.Name = "maininc_chi_edu_year_label7"
+        Me.maininc_chi_edu_year_label7.Size = New System.Drawing.Size(30, 12)
+        Me.maininc_chi_edu_year_label7.TabIndex = 1
+        Me.maininc_chi_edu_year_label7.Text = "学年"
+        '
+        'maininc_chi_edu_year_text7
+        '
+        Me.maininc_chi_edu_year_text7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_7BindingSource, "sch_status_grade", True))
+        Me.maininc_chi_edu_year_text7.Location = New System.Drawing.Point(387, 8)
+        Me.maininc_chi_edu_year_text7.Name = "maininc_chi_edu_year_text7"
+        Me.maininc_chi_edu_year_text7.Size = New System.Drawing.Size(20, 12)
+        Me.maininc_chi_edu_year_text7.TabIndex = 2
+        '
+        'maininc_chi_edu_status_label7
+        '
+        Me.maininc_chi_edu_status_label7.AutoSize = True
+        Me.maininc_chi_edu_status_label7.Location = New System.Drawing.Point(229, 8)
+        Me.maininc_chi_edu_status_label7.Name = "maininc_chi_edu_status_label7"
+        Me.maininc_chi_edu_status_label7.Size = New System.Drawing.Size(50, 12)
+        Me.maininc_chi_edu_status_label7.TabIndex = 3
+        Me.maininc_chi_edu_status_label7.Text = "就学状況"
+        '
+        'maininc_chi_edu_status_combo7
+        '
+        Me.maininc_chi_edu_status_combo7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_7BindingSource, "sch_status_mno", True))
+        Me.maininc_chi_edu_status_combo7.Location = New System.Drawing.Point(285, 8)
+        Me.maininc_chi_edu_status_combo7.Name = "maininc_chi_edu_status_combo7"
+        Me.maininc_chi_edu_status_combo7.Size = New System.Drawing.Size(60, 12)
+        Me.maininc_chi_edu_status_combo7.TabIndex = 4
+        '
+        'maininc_chi_edu_fs_age_label7
+        '
+        Me.maininc_chi_edu_fs_age_label7.AutoSize = True
+        Me.maininc_chi_edu_fs_age_label7.Location = New System.Drawing.Point(183, 8)
+        Me.maininc_chi_edu_fs_age_label7.Name = "maininc_chi_edu_fs_age_label7"
+        Me.maininc_chi_edu_fs_age_label7.Size = New System.Drawing.Size(40, 12)
+        Me.maininc_chi_edu_fs_age_label7.TabIndex = 5
+        '
+        'maininc_chi_edu_age_label7
+        '
+        Me.maininc_chi_edu_age_label7.AutoSize = True
+        Me.maininc_chi_edu_age_label7.Location = New System.Drawing.Point(147, 8)
+        Me.maininc_chi_edu_age_label7.Name = "maininc_chi_edu_age_label7"
+        Me.maininc_chi_edu_age_label7.Size = New System.Drawing.Size(30, 12)
+        Me.maininc_chi_edu_age_label7.TabIndex = 6
+        Me.maininc_chi_edu_age_label7.Text = "年齢"
+        '
+        'maininc_chi_edu_fsno_label7
+        '
+        Me.maininc_chi_edu_fsno_label7.AutoSize = True
+        Me.maininc_chi_edu_fsno_label7.Location = New System.Drawing.Point(5, 8)
+        Me.maininc_chi_edu_fsno_label7.Name = "maininc_chi_edu_fsno_label7"
+        Me.maininc_chi_edu_fsno_label7.Size = New System.Drawing.Size(40, 12)
+        Me.maininc_chi_edu_fsno_label7.TabIndex = 7
+        Me.maininc_chi_edu_fsno_label7.Text = "お子様"
+        '
+        'maininc_chi_edu_fsno_text7
+        '
+        Me.maininc_chi_edu_fsno_text7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_7BindingSource, "child_edu_fs_no", True))
+        Me.maininc_chi_edu_fsno_text7.Location = New System.Drawing.Point(51, 8)
+        Me.maininc_chi_edu_fsno_text7.Name = "maininc_chi_edu_fsno_text7"
+        Me.maininc_chi_edu_fsno_text7.Size = New System.Drawing.Size(90, 12)
+        Me.maininc_chi_edu_fsno_text7.TabIndex = 8
+        '
+        'maininc_chi_edu_school_val_panel7
+        '
+        Me.maininc_chi_edu_school_val_panel7.Controls.Add(Me.maininc_chi_edu_kind_school_val7)
+        Me.maininc_chi_edu_school_val_panel7.Controls.Add(Me.maininc_chi_edu_colleges_val_label7)
+        Me.maininc_chi_edu_school_val_panel7.Controls.Add(Me.maininc_chi_edu_college_val_det_btn7)
+        Me.maininc_chi_edu_school_val_panel7.Controls.Add(Me.maininc_chi_edu_college_val_label7)
+        Me.maininc_chi_edu_school_val_panel7.Controls.Add(Me.maininc_chi_edu_high_val_det_btn7)
+        Me.maininc_chi_edu_school_val_panel7.Controls.Add(Me.maininc_chi_edu_high_val_label7)
+        Me.maininc_chi_edu_school_val_panel7.Controls.Add(Me.maininc_chi_edu_mid_val_det_btn7)
+        Me.maininc_chi_edu_school_val_panel7.Controls.Add(Me.maininc_chi_edu_mid_val_label7)
+        Me.maininc_chi_edu_school_val_panel7.Controls.Add(Me.maininc_chi_edu_ele_val_det_btn7)
+        Me.maininc_chi_edu_school_val_panel7.Controls.Add(Me.maininc_chi_edu_ele_val_label7)
+        Me.maininc_chi_edu_school_val_panel7.Controls.Add(Me.maininc_chi_edu_kind_val_det_btn7)
+        Me.maininc_chi_edu_school_val_panel7.Controls.Add(Me.maininc_chi_edu_kind_val_label7)
+        Me.maininc_chi_edu_school_val_panel7.Controls.Add(Me.maininc_chi_edu_school_val_label7)
+        Me.maininc_chi_edu_school_val_panel7.Controls.Add(Me.maininc_chi_edu_all_val_label7)
+        Me.maininc_chi_edu_school_val_panel7.Controls.Add(Me.maininc_chi_edu_ele_school_val7)
+        Me.maininc_chi_edu_school_val_panel7.Controls.Add(Me.maininc_chi_edu_mid_school_val7)
+        Me.maininc_chi_edu_school_val_panel7.Controls.Add(Me.maininc_chi_edu_high_school_val7)
+        Me.maininc_chi_edu_school_val_panel7.Controls.Add(Me.maininc_chi_edu_college_school_val7)
+        Me.maininc_chi_edu_school_val_panel7.Controls.Add(Me.maininc_chi_edu_school_test_val_btn7)
+        Me.maininc_chi_edu_school_val_panel7.Location = New System.Drawing.Point(3, 74)
+        Me.maininc_chi_edu_school_val_panel7.Name = "maininc_chi_edu_school_val_panel7"
+        Me.maininc_chi_edu_school_val_panel7.Size = New System.Drawing.Size(845, 46)
+        Me.maininc_chi_edu_school_val_panel7.TabIndex = 9
+        '
+        'maininc_chi_edu_kind_school_val7
+        '
+        Me.maininc_chi_edu_kind_school_val7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_7BindingSource, "kind_school_val", True))
+        Me.maininc_chi_edu_kind_school_val7.Location = New System.Drawing.Point(70, 19)
+        Me.maininc_chi_edu_kind_school_val7.Name = "maininc_chi_edu_kind_school_val7"
+        Me.maininc_chi_edu_kind_school_val7.Size = New System.Drawing.Size(58, 19)
+        Me.maininc_chi_edu_kind_school_val7.TabIndex = 0
+        '
+        'maininc_chi_edu_colleges_val_label7
+        '
+        Me.maininc_chi_edu_colleges_val_label7.AutoSize = True
+        Me.maininc_chi_edu_colleges_val_label7.Location = New System.Drawing.Point(620, 3)
+        Me.maininc_chi_edu_colleges_val_label7.Name = "maininc_chi_edu_colleges_val_label7"
+        Me.maininc_chi_edu_colleges_val_label7.Size = New System.Drawing.Size(100, 12)
+        Me.maininc_chi_edu_colleges_val_label7.TabIndex = 1
+        Me.maininc_chi_edu_colleges_val_label7.Text = "大学等"
+        '
+        'maininc_chi_edu_college_val_det_btn7
+        '
+        Me.maininc_chi_edu_college_val_det_btn7.Location = New System.Drawing.Point(570, 18)
+        Me.maininc_chi_edu_college_val_det_btn7.Name = "maininc_chi_edu_college_val_det_btn7"
+        Me.maininc_chi_edu_college_val_det_btn7.Size = New System.Drawing.Size(40, 21)
+        Me.maininc_chi_edu_college_val_det_btn7.TabIndex = 2
+        Me.maininc_chi_edu_college_val_det_btn7.Text = "詳細"
+        Me.maininc_chi_edu_college_val_det_btn7.UseVisualStyleBackColor = True
+        '
+        'maininc_chi_edu_college_val_label7
+        '
+        Me.maininc_chi_edu_college_val_label7.AutoSize = True
+        Me.maininc_chi_edu_college_val_label7.Location = New System.Drawing.Point(510, 3)
+        Me.maininc_chi_edu_college_val_label7.Name = "maininc_chi_edu_college_val_label7"
+        Me.maininc_chi_edu_college_val_label7.Size = New System.Drawing.Size(100, 12)
+        Me.maininc_chi_edu_college_val_label7.TabIndex = 3
+        Me.maininc_chi_edu_college_val_label7.Text = "大学"
+        '
+        'maininc_chi_edu_high_val_det_btn7
+        '
+        Me.maininc_chi_edu_high_val_det_btn7.Location = New System.Drawing.Point(460, 18)
+        Me.maininc_chi_edu_high_val_det_btn7.Name = "maininc_chi_edu_high_val_det_btn7"
+        Me.maininc_chi_edu_high_val_det_btn7.Size = New System.Drawing.Size(40, 21)
+        Me.maininc_chi_edu_high_val_det_btn7.TabIndex = 4
+        Me.maininc_chi_edu_high_val_det_btn7.Text = "詳細"
+        Me.maininc_chi_edu_high_val_det_btn7.UseVisualStyleBackColor = True
+        '
+        'maininc_chi_edu_high_val_label7
+        '
+        Me.maininc_chi_edu_high_val_label7.AutoSize = True
+        Me.maininc_chi_edu_high_val_label7.Location = New System.Drawing.Point(400, 3)
+        Me.maininc_chi_edu_high_val_label7.Name = "maininc_chi_edu_high_val_label7"
+        Me.maininc_chi_edu_high_val_label7.Size = New System.Drawing.Size(100, 12)
+        Me.maininc_chi_edu_high_val_label7.TabIndex = 5
+        Me.maininc_chi_edu_high_val_label7.Text = "高校"
+        '
+        'maininc_chi_edu_mid_val_det_btn7
+        '
+        Me.maininc_chi_edu_mid_val_det_btn7.Location = New System.Drawing.Point(350, 18)
+        Me.maininc_chi_edu_mid_val_det_btn7.Name = "maininc_chi_edu_mid_val_det_btn7"
+        Me.maininc_chi_edu_mid_val_det_btn7.Size = New System.Drawing.Size(40, 21)
+        Me.maininc_chi_edu_mid_val_det_btn7.TabIndex = 6
+        Me.maininc_chi_edu_mid_val_det_btn7.Text = "詳細"
+        Me.maininc_chi_edu_mid_val_det_btn7.UseVisualStyleBackColor = True
+        '
+        'maininc_chi_edu_mid_val_label7
+        '
+        Me.maininc_chi_edu_mid_val_label7.AutoSize = True
+        Me.maininc_chi_edu_mid_val_label7.Location = New System.Drawing.Point(290, 3)
+        Me.maininc_chi_edu_mid_val_label7.Name = "maininc_chi_edu_mid_val_label7"
+        Me.maininc_chi_edu_mid_val_label7.Size = New System.Drawing.Size(100, 12)
+        Me.maininc_chi_edu_mid_val_label7.TabIndex = 7
+        Me.maininc_chi_edu_mid_val_label7.Text = "中学校"
+        '
+        'maininc_chi_edu_ele_val_det_btn7
+        '
+        Me.maininc_chi_edu_ele_val_det_btn7.Location = New System.Drawing.Point(240, 18)
+        Me.maininc_chi_edu_ele_val_det_btn7.Name = "maininc_chi_edu_ele_val_det_btn7"
+        Me.maininc_chi_edu_ele_val_det_btn7.Size = New System.Drawing.Size(40, 21)
+        Me.maininc_chi_edu_ele_val_det_btn7.TabIndex = 8
+        Me.maininc_chi_edu_ele_val_det_btn7.Text = "詳細"
+        Me.maininc_chi_edu_ele_val_det_btn7.UseVisualStyleBackColor = True
+        '
+        'maininc_chi_edu_ele_val_label7
+        '
+        Me.maininc_chi_edu_ele_val_label7.AutoSize = True
+        Me.maininc_chi_edu_ele_val_label7.Location = New System.Drawing.Point(180, 3)
+        Me.maininc_chi_edu_ele_val_label7.Name = "maininc_chi_edu_ele_val_label7"
+        Me.maininc_chi_edu_ele_val_label7.Size = New System.Drawing.Size(100, 12)
+        Me.maininc_chi_edu_ele_val_label7.TabIndex = 9
+        Me.maininc_chi_edu_ele_val_label7.Text = "小学校"
+        '
+        'maininc_chi_edu_kind_val_det_btn7
+        '
+        Me.maininc_chi_edu_kind_val_det_btn7.Location = New System.Drawing.Point(130, 18)
+        Me.maininc_chi_edu_kind_val_det_btn7.Name = "maininc_chi_edu_kind_val_det_btn7"
+        Me.maininc_chi_edu_kind_val_det_btn7.Size = New System.Drawing.Size(40, 21)
+        Me.maininc_chi_edu_kind_val_det_btn7.TabIndex = 10
+        Me.maininc_chi_edu_kind_val_det_btn7.Text = "詳細"
+        Me.maininc_chi_edu_kind_val_det_btn7.UseVisualStyleBackColor = True
+        '
+        'maininc_chi_edu_kind_val_label7
+        '
+        Me.maininc_chi_edu_kind_val_label7.AutoSize = True
+        Me.maininc_chi_edu_kind_val_label7.Location = New System.Drawing.Point(70, 3)
+        Me.maininc_chi_edu_kind_val_label7.Name = "maininc_chi_edu_kind_val_label7"
+        Me.maininc_chi_edu_kind_val_label7.Size = New System.Drawing.Size(100, 12)
+        Me.maininc_chi_edu_kind_val_label7.TabIndex = 11
+        Me.maininc_chi_edu_kind_val_label7.Text = "幼稚園"
+        '
+        'maininc_chi_edu_school_val_label7
+        '
+        Me.maininc_chi_edu_school_val_label7.AutoSize = True
+        Me.maininc_chi_edu_school_val_label7.Location = New System.Drawing.Point(5, 24)
+        Me.maininc_chi_edu_school_val_label7.Name = "maininc_chi_edu_school_val_label7"
+        Me.maininc_chi_edu_school_val_label7.Size = New System.Drawing.Size(60, 12)
+        Me.maininc_chi_edu_school_val_label7.TabIndex = 12
+        Me.maininc_chi_edu_school_val_label7.Text = "教育費"
+        '
+        'maininc_chi_edu_all_val_label7
+        '
+        Me.maininc_chi_edu_all_val_label7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_7BindingSource, "all_val", True))
+        Me.maininc_chi_edu_all_val_label7.Location = New System.Drawing.Point(3, 17)
+        Me.maininc_chi_edu_all_val_label7.Name = "maininc_chi_edu_all_val_label7"
+        Me.maininc_chi_edu_all_val_label7.Size = New System.Drawing.Size(80, 12)
+        Me.maininc_chi_edu_all_val_label7.TabIndex = 13
+        '
+        'maininc_chi_edu_ele_school_val7
+        '
+        Me.maininc_chi_edu_ele_school_val7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_7BindingSource, "ele_school_val", True))
+        Me.maininc_chi_edu_ele_school_val7.Location = New System.Drawing.Point(180, 19)
+        Me.maininc_chi_edu_ele_school_val7.Name = "maininc_chi_edu_ele_school_val7"
+        Me.maininc_chi_edu_ele_school_val7.Size = New System.Drawing.Size(58, 19)
+        Me.maininc_chi_edu_ele_school_val7.TabIndex = 14
+        '
+        'maininc_chi_edu_mid_school_val7
+        '
+        Me.maininc_chi_edu_mid_school_val7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_7BindingSource, "mid_school_val", True))
+        Me.maininc_chi_edu_mid_school_val7.Location = New System.Drawing.Point(290, 19)
+        Me.maininc_chi_edu_mid_school_val7.Name = "maininc_chi_edu_mid_school_val7"
+        Me.maininc_chi_edu_mid_school_val7.Size = New System.Drawing.Size(58, 19)
+        Me.maininc_chi_edu_mid_school_val7.TabIndex = 15
+        '
+        'maininc_chi_edu_high_school_val7
+        '
+        Me.maininc_chi_edu_high_school_val7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_7BindingSource, "high_school_val", True))
+        Me.maininc_chi_edu_high_school_val7.Location = New System.Drawing.Point(400, 19)
+        Me.maininc_chi_edu_high_school_val7.Name = "maininc_chi_edu_high_school_val7"
+        Me.maininc_chi_edu_high_school_val7.Size = New System.Drawing.Size(58, 19)
+        Me.maininc_chi_edu_high_school_val7.TabIndex = 16
+        '
+        'maininc_chi_edu_college_school_val7
+        '
+        Me.maininc_chi_edu_college_school_val7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_7BindingSource, "univ_school_val", True))
+        Me.maininc_chi_edu_college_school_val7.Location = New System.Drawing.Point(510, 19)
+        Me.maininc_chi_edu_college_school_val7.Name = "maininc_chi_edu_college_school_val7"
+        Me.maininc_chi_edu_college_school_val7.Size = New System.Drawing.Size(58, 19)
+        Me.maininc_chi_edu_college_school_val7.TabIndex = 17
+        '
+        'maininc_chi_edu_school_test_val_btn7
+        '
+        Me.maininc_chi_edu_school_test_val_btn7.Location = New System.Drawing.Point(620, 17)
+        Me.maininc_chi_edu_school_test_val_btn7.Name = "maininc_chi_edu_school_test_val_btn7"
+        Me.maininc_chi_edu_school_test_val_btn7.Size = New System.Drawing.Size(100, 23)
+        Me.maininc_chi_edu_school_test_val_btn7.TabIndex = 18
+        Me.maininc_chi_edu_school_test_val_btn7.Text = "教育費参考資料"
+        Me.maininc_chi_edu_school_test_val_btn7.UseVisualStyleBackColor = True
+        '
         'maininc_chi_edu_school_type_panel7
         '
         Me.maininc_chi_edu_school_type_panel7.Controls.Add(Me.maininc_chi_edu_area_mno7)
@@ -3900,7 +4168,7 @@ Partial Class Form1
         '
         Me.subinc_house_datalist.AllowUserToResizeRows = False
         Me.subinc_house_datalist.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.subinc_house_datalist.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.subinchouse_rentchangemno_colum, Me.subinchouse_rent_colum, Me.subinchouse_housingcosts_colum, Me.subinchouse_mortgageremrate_colum, Me.subinchouse_realestateno_colum, Me.subinchouse_hhitemmno_colum, Me.subinchouse_scheyear_colum, Me.subinchouse_scheloc_colum, Me.subinchouse_buildtypemno1_colum, Me.subinchouse_buildtypemno2_colum, Me.subinchouse_scheval_colum, Me.subinchouse_downpayment_colum, Me.subinchouse_houserepmno_colum, Me.subinchouse_payyear_colum, Me.subinchouse_interestrate_colum, Me.subinchouse_whoaid_colum, Me.subinchouse_aidval_colum, Me.subinchouse_propertytax_colum, Me.subinchouse_parkingfees_colum, Me.subinchouse_commonexpenses_colum, Me.subinchouse_insurace_colum, Me.subinchouse_allvalue_colum, Me.subinc_house_val, Me.subinc_house_all_val, Me.IdDataGridViewTextBoxColumn32, Me.subinchouse_family_no_colum, Me.subinchouse_fami_pat_no_colum, Me.subinchouse_emergency_pat_no_colum, Me.HousenoDataGridViewTextBoxColumn4})
+        Me.subinc_house_datalist.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.subinchouse_rentchangemno_colum, Me.subinchouse_rent_colum, Me.subinchouse_housingcosts_colum, Me.subinchouse_mortgageremrate_colum, Me.subinchouse_realestateno_colum, Me.subinchouse_hhitemmno_colum, Me.subinchouse_scheyear_colum, Me.subinchouse_scheloc_colum, Me.subinchouse_buildtypemno1_colum, Me.subinchouse_buildtypemno2_colum, Me.subinchouse_scheval_colum, Me.subinchouse_downpayment_colum, Me.subinchouse_houserepmno_colum, Me.subinchouse_payyear_colum, Me.subinchouse_interestrate_colum, Me.subinchouse_whoaid_colum, Me.subinchouse_aidval_colum, Me.subinchouse_propertytax_colum, Me.subinchouse_parkingfees_colum, Me.subinchouse_commonexpenses_colum, Me.subinchouse_insurace_colum, Me.subinchouse_allvalue_colum, Me.subinc_house_val, Me.subinc_house_all_val, Me.IdDataGridViewTextBoxColumn32, Me.subinchouse_family_no_colum, Me.subinchouse_fami_pat_no_colum, Me.subinchouse_emergency_pat_no_colum, Me.HousenoDataGridViewTextBoxColumn4, Me.HctypemnoDataGridViewTextBoxColumn4, Me.AllexpensesDataGridViewTextBoxColumn3})
         Me.subinc_house_datalist.DataSource = Me.Emehousetbl3BindingSource
         Me.subinc_house_datalist.Location = New System.Drawing.Point(6, 48)
         Me.subinc_house_datalist.Name = "subinc_house_datalist"
@@ -3975,17 +4243,17 @@ Partial Class Form1
         Me.subinchouse_buildtypemno1_colum.DataSource = Me.Buildtypemst1BindingSource
         Me.subinchouse_buildtypemno1_colum.DataPropertyName = "build_type_mno1"
         Me.subinchouse_buildtypemno1_colum.DisplayMember = "build_type_name1"
-        Me.subinchouse_buildtypemno1_colum.HeaderText = "建物種類"
+        Me.subinchouse_buildtypemno1_colum.HeaderText = "建物種類１"
         Me.subinchouse_buildtypemno1_colum.Name = "subinchouse_buildtypemno1_colum"
         Me.subinchouse_buildtypemno1_colum.ValueMember = "build_type_name1"
-        Me.subinchouse_buildtypemno1_colum.Width = 66
+        Me.subinchouse_buildtypemno1_colum.Width = 78
         '
         'subinchouse_buildtypemno2_colum
         '
         Me.subinchouse_buildtypemno2_colum.DataSource = Me.Buildtypemst2BindingSource
         Me.subinchouse_buildtypemno2_colum.DataPropertyName = "build_type_mno2"
         Me.subinchouse_buildtypemno2_colum.DisplayMember = "build_type_name2"
-        Me.subinchouse_buildtypemno2_colum.HeaderText = "新築・中古"
+        Me.subinchouse_buildtypemno2_colum.HeaderText = "建物種類２"
         Me.subinchouse_buildtypemno2_colum.Name = "subinchouse_buildtypemno2_colum"
         Me.subinchouse_buildtypemno2_colum.ValueMember = "build_type_name2"
         Me.subinchouse_buildtypemno2_colum.Width = 78
@@ -3993,9 +4261,9 @@ Partial Class Form1
         'subinchouse_scheval_colum
         '
         Me.subinchouse_scheval_colum.DataPropertyName = "sche_val"
-        Me.subinchouse_scheval_colum.HeaderText = "予定額"
+        Me.subinchouse_scheval_colum.HeaderText = "予定価格"
         Me.subinchouse_scheval_colum.Name = "subinchouse_scheval_colum"
-        Me.subinchouse_scheval_colum.Width = 60
+        Me.subinchouse_scheval_colum.Width = 66
         '
         'subinchouse_downpayment_colum
         '
@@ -4073,7 +4341,7 @@ Partial Class Form1
         'subinchouse_allvalue_colum
         '
         Me.subinchouse_allvalue_colum.DataPropertyName = "all_val"
-        Me.subinchouse_allvalue_colum.HeaderText = "all_val"
+        Me.subinchouse_allvalue_colum.HeaderText = "総額"
         Me.subinchouse_allvalue_colum.Name = "subinchouse_allvalue_colum"
         Me.subinchouse_allvalue_colum.Width = 60
         '
@@ -4087,9 +4355,9 @@ Partial Class Form1
         'subinc_house_all_val
         '
         Me.subinc_house_all_val.DataPropertyName = "house_all_val"
-        Me.subinc_house_all_val.HeaderText = "合計"
+        Me.subinc_house_all_val.HeaderText = "住宅費合計"
         Me.subinc_house_all_val.Name = "subinc_house_all_val"
-        Me.subinc_house_all_val.Width = 60
+        Me.subinc_house_all_val.Width = 78
         '
         'IdDataGridViewTextBoxColumn32
         '
@@ -4125,6 +4393,20 @@ Partial Class Form1
         Me.HousenoDataGridViewTextBoxColumn4.HeaderText = "house_no"
         Me.HousenoDataGridViewTextBoxColumn4.Name = "HousenoDataGridViewTextBoxColumn4"
         Me.HousenoDataGridViewTextBoxColumn4.Visible = False
+        '
+        'HctypemnoDataGridViewTextBoxColumn4
+        '
+        Me.HctypemnoDataGridViewTextBoxColumn4.DataPropertyName = "hc_type_mno"
+        Me.HctypemnoDataGridViewTextBoxColumn4.HeaderText = "住居形態"
+        Me.HctypemnoDataGridViewTextBoxColumn4.Name = "HctypemnoDataGridViewTextBoxColumn4"
+        Me.HctypemnoDataGridViewTextBoxColumn4.Visible = False
+        '
+        'AllexpensesDataGridViewTextBoxColumn3
+        '
+        Me.AllexpensesDataGridViewTextBoxColumn3.DataPropertyName = "all_expenses"
+        Me.AllexpensesDataGridViewTextBoxColumn3.HeaderText = "総額"
+        Me.AllexpensesDataGridViewTextBoxColumn3.Name = "AllexpensesDataGridViewTextBoxColumn3"
+        Me.AllexpensesDataGridViewTextBoxColumn3.Visible = False
         '
         'subinc_house_all_panel
         '
@@ -4199,44 +4481,44 @@ Partial Class Form1
         'subincdurablegoods_name_colum
         '
         Me.subincdurablegoods_name_colum.DataPropertyName = "durable_goods_name"
-        Me.subincdurablegoods_name_colum.HeaderText = "品目"
+        Me.subincdurablegoods_name_colum.HeaderText = "項目"
         Me.subincdurablegoods_name_colum.Name = "subincdurablegoods_name_colum"
         Me.subincdurablegoods_name_colum.Width = 60
         '
         'subincdurablegoods_buyschetime_colum
         '
         Me.subincdurablegoods_buyschetime_colum.DataPropertyName = "buy_sche_time"
-        Me.subincdurablegoods_buyschetime_colum.HeaderText = "購入予定"
+        Me.subincdurablegoods_buyschetime_colum.HeaderText = "購入予定年次"
         Me.subincdurablegoods_buyschetime_colum.Name = "subincdurablegoods_buyschetime_colum"
-        Me.subincdurablegoods_buyschetime_colum.Width = 66
+        Me.subincdurablegoods_buyschetime_colum.Width = 90
         '
         'subincdurablegoods_buybudget_colum
         '
         Me.subincdurablegoods_buybudget_colum.DataPropertyName = "buy_budget"
-        Me.subincdurablegoods_buybudget_colum.HeaderText = "予算"
+        Me.subincdurablegoods_buybudget_colum.HeaderText = "予算額"
         Me.subincdurablegoods_buybudget_colum.Name = "subincdurablegoods_buybudget_colum"
         Me.subincdurablegoods_buybudget_colum.Width = 60
         '
         'subincdurablegoods_constiming_colum
         '
         Me.subincdurablegoods_constiming_colum.DataPropertyName = "cons_timing"
-        Me.subincdurablegoods_constiming_colum.HeaderText = "買替周期"
+        Me.subincdurablegoods_constiming_colum.HeaderText = "購入時期"
         Me.subincdurablegoods_constiming_colum.Name = "subincdurablegoods_constiming_colum"
         Me.subincdurablegoods_constiming_colum.Width = 66
         '
         'subincdurablegoods_consendage_colum
         '
         Me.subincdurablegoods_consendage_colum.DataPropertyName = "cons_endage"
-        Me.subincdurablegoods_consendage_colum.HeaderText = "終了年齢"
+        Me.subincdurablegoods_consendage_colum.HeaderText = "継続終了年齢"
         Me.subincdurablegoods_consendage_colum.Name = "subincdurablegoods_consendage_colum"
-        Me.subincdurablegoods_consendage_colum.Width = 66
+        Me.subincdurablegoods_consendage_colum.Width = 90
         '
         'subincdurablegoods_allvalue_colum
         '
         Me.subincdurablegoods_allvalue_colum.DataPropertyName = "buy_val"
-        Me.subincdurablegoods_allvalue_colum.HeaderText = "合計"
+        Me.subincdurablegoods_allvalue_colum.HeaderText = "購入予算計"
         Me.subincdurablegoods_allvalue_colum.Name = "subincdurablegoods_allvalue_colum"
-        Me.subincdurablegoods_allvalue_colum.Width = 60
+        Me.subincdurablegoods_allvalue_colum.Width = 78
         '
         'IdDataGridViewTextBoxColumn41
         '
@@ -4353,44 +4635,44 @@ Partial Class Form1
         'subincleisure_name_colum
         '
         Me.subincleisure_name_colum.DataPropertyName = "leisure_name"
-        Me.subincleisure_name_colum.HeaderText = "項目"
+        Me.subincleisure_name_colum.HeaderText = "レジャー資金"
         Me.subincleisure_name_colum.Name = "subincleisure_name_colum"
-        Me.subincleisure_name_colum.Width = 60
+        Me.subincleisure_name_colum.Width = 90
         '
         'subincleisure_buyschetime_colum
         '
         Me.subincleisure_buyschetime_colum.DataPropertyName = "buy_sche_time"
-        Me.subincleisure_buyschetime_colum.HeaderText = "購入予定"
+        Me.subincleisure_buyschetime_colum.HeaderText = "購入予定年次"
         Me.subincleisure_buyschetime_colum.Name = "subincleisure_buyschetime_colum"
-        Me.subincleisure_buyschetime_colum.Width = 66
+        Me.subincleisure_buyschetime_colum.Width = 90
         '
         'subincleisure_buybudget_colum
         '
         Me.subincleisure_buybudget_colum.DataPropertyName = "buy_budget"
-        Me.subincleisure_buybudget_colum.HeaderText = "予算"
+        Me.subincleisure_buybudget_colum.HeaderText = "予算額"
         Me.subincleisure_buybudget_colum.Name = "subincleisure_buybudget_colum"
         Me.subincleisure_buybudget_colum.Width = 60
         '
         'subincleisure_constiming_colum
         '
         Me.subincleisure_constiming_colum.DataPropertyName = "cons_timing"
-        Me.subincleisure_constiming_colum.HeaderText = "買替周期"
+        Me.subincleisure_constiming_colum.HeaderText = "購入時期"
         Me.subincleisure_constiming_colum.Name = "subincleisure_constiming_colum"
         Me.subincleisure_constiming_colum.Width = 66
         '
         'subincleisure_consendage_colum
         '
         Me.subincleisure_consendage_colum.DataPropertyName = "cons_endage"
-        Me.subincleisure_consendage_colum.HeaderText = "終了年齢"
+        Me.subincleisure_consendage_colum.HeaderText = "継続終了年齢"
         Me.subincleisure_consendage_colum.Name = "subincleisure_consendage_colum"
-        Me.subincleisure_consendage_colum.Width = 66
+        Me.subincleisure_consendage_colum.Width = 90
         '
         'subincleisure_allvalue_colum
         '
         Me.subincleisure_allvalue_colum.DataPropertyName = "buy_val"
-        Me.subincleisure_allvalue_colum.HeaderText = "合計"
+        Me.subincleisure_allvalue_colum.HeaderText = "購入予算計"
         Me.subincleisure_allvalue_colum.Name = "subincleisure_allvalue_colum"
-        Me.subincleisure_allvalue_colum.Width = 60
+        Me.subincleisure_allvalue_colum.Width = 78
         '
         'IdDataGridViewTextBoxColumn40
         '
@@ -9022,287 +9304,6 @@ Partial Class Form1
         Me.retirement1_btn.TabIndex = 1
         Me.retirement1_btn.Text = "年金計算（本人）"
         Me.retirement1_btn.UseVisualStyleBackColor = True
-        '
-        'retirement2_btn
-        '
-        Me.retirement2_btn.Location = New System.Drawing.Point(193, 18)
-        Me.retirement2_btn.Name = "retirement2_btn"
-        Me.retirement2_btn.Size = New System.Drawing.Size(122, 23)
-        Me.retirement2_btn.TabIndex = 2
-        Me.retirement2_btn.Text = "年金計算（配偶者）"
-        Me.retirement2_btn.UseVisualStyleBackColor = True
-        '
-        'surpen_fai_datalist2
-        '
-        Me.surpen_fai_datalist2.AllowUserToResizeRows = False
-        Me.surpen_fai_datalist2.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.surpen_fai_datalist2.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.surpenfai_fsno_colum2, Me.surpenfai_monaveearn_colum2, Me.surpenfai_inspensionage_colum2, Me.DataGridViewTextBoxColumn13, Me.DataGridViewTextBoxColumn14, Me.surpenfai_taxable_colum2, Me.DataGridViewTextBoxColumn29, Me.surpenfai_family_no_colum2, Me.surpenfai_fami_pat_no_colum2, Me.surpenfai_surpen_fai_no_colum2})
-        Me.surpen_fai_datalist2.DataSource = Me.Surpenfaitbl1BindingSource
-        Me.surpen_fai_datalist2.Location = New System.Drawing.Point(6, 45)
-        Me.surpen_fai_datalist2.Name = "surpen_fai_datalist2"
-        Me.surpen_fai_datalist2.RowTemplate.Height = 21
-        Me.surpen_fai_datalist2.Size = New System.Drawing.Size(963, 130)
-        Me.surpen_fai_datalist2.TabIndex = 3
-        '
-        'surpenfai_fsno_colum2
-        '
-        Me.surpenfai_fsno_colum2.DataPropertyName = "surpen_fai_fs_no"
-        Me.surpenfai_fsno_colum2.HeaderText = "対象者"
-        Me.surpenfai_fsno_colum2.Name = "surpenfai_fsno_colum2"
-        Me.surpenfai_fsno_colum2.Width = 60
-        '
-        'surpenfai_monaveearn_colum2
-        '
-        Me.surpenfai_monaveearn_colum2.DataPropertyName = "mon_ave_earn"
-        Me.surpenfai_monaveearn_colum2.HeaderText = "平均標準報酬月額"
-        Me.surpenfai_monaveearn_colum2.Name = "surpenfai_monaveearn_colum2"
-        Me.surpenfai_monaveearn_colum2.Width = 110
-        '
-        'surpenfai_inspensionage_colum2
-        '
-        Me.surpenfai_inspensionage_colum2.DataPropertyName = "ins_pension_age"
-        Me.surpenfai_inspensionage_colum2.HeaderText = "被保険者期間"
-        Me.surpenfai_inspensionage_colum2.Name = "surpenfai_inspensionage_colum2"
-        Me.surpenfai_inspensionage_colum2.Width = 90
-        '
-        'DataGridViewTextBoxColumn13
-        '
-        Me.DataGridViewTextBoxColumn13.DataPropertyName = "mon_ave_earn2"
-        Me.DataGridViewTextBoxColumn13.HeaderText = "平均標準報酬額"
-        Me.DataGridViewTextBoxColumn13.Name = "DataGridViewTextBoxColumn13"
-        Me.DataGridViewTextBoxColumn13.Width = 102
-        '
-        'DataGridViewTextBoxColumn14
-        '
-        Me.DataGridViewTextBoxColumn14.DataPropertyName = "ins_pension_age2"
-        Me.DataGridViewTextBoxColumn14.HeaderText = "被保険者期間2"
-        Me.DataGridViewTextBoxColumn14.Name = "DataGridViewTextBoxColumn14"
-        Me.DataGridViewTextBoxColumn14.Width = 96
-        '
-        'surpenfai_taxable_colum2
-        '
-        Me.surpenfai_taxable_colum2.DataSource = Me.YesnomstBindingSource
-        Me.surpenfai_taxable_colum2.DataPropertyName = "taxable"
-        Me.surpenfai_taxable_colum2.DisplayMember = "yesno"
-        Me.surpenfai_taxable_colum2.HeaderText = "課税"
-        Me.surpenfai_taxable_colum2.Name = "surpenfai_taxable_colum2"
-        Me.surpenfai_taxable_colum2.ValueMember = "yesno"
-        Me.surpenfai_taxable_colum2.Width = 60
-        '
-        'DataGridViewTextBoxColumn29
-        '
-        Me.DataGridViewTextBoxColumn29.DataPropertyName = "slide_rate"
-        Me.DataGridViewTextBoxColumn29.HeaderText = "スライド率"
-        Me.DataGridViewTextBoxColumn29.Name = "DataGridViewTextBoxColumn29"
-        Me.DataGridViewTextBoxColumn29.Width = 78
-        '
-        'surpenfai_family_no_colum2
-        '
-        Me.surpenfai_family_no_colum2.DataPropertyName = "family_no"
-        Me.surpenfai_family_no_colum2.HeaderText = "family_no"
-        Me.surpenfai_family_no_colum2.Name = "surpenfai_family_no_colum2"
-        Me.surpenfai_family_no_colum2.Visible = False
-        '
-        'surpenfai_fami_pat_no_colum2
-        '
-        Me.surpenfai_fami_pat_no_colum2.DataPropertyName = "fami_pat_no"
-        Me.surpenfai_fami_pat_no_colum2.HeaderText = "fami_pat_no"
-        Me.surpenfai_fami_pat_no_colum2.Name = "surpenfai_fami_pat_no_colum2"
-        Me.surpenfai_fami_pat_no_colum2.Visible = False
-        '
-        'surpenfai_surpen_fai_no_colum2
-        '
-        Me.surpenfai_surpen_fai_no_colum2.DataPropertyName = "surpen_fai_no"
-        Me.surpenfai_surpen_fai_no_colum2.HeaderText = "surpen_fai_no"
-        Me.surpenfai_surpen_fai_no_colum2.Name = "surpenfai_surpen_fai_no_colum2"
-        Me.surpenfai_surpen_fai_no_colum2.Visible = False
-        '
-        'surpen_fai_datalist1
-        '
-        Me.surpen_fai_datalist1.AllowUserToResizeRows = False
-        Me.surpen_fai_datalist1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.surpen_fai_datalist1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.surpenfai_fsno_colum1, Me.surpenfai_monaveearn_colum1, Me.surpenfai_inspension_colum1, Me.mon_ave_earn2, Me.ins_pension_age2, Me.surpenfai_taxable_colum1, Me.DataGridViewTextBoxColumn28, Me.surpenfai_family_no_colum1, Me.surpenfai_fami_pat_no_colum1, Me.surpenfai_surpen_fai_no_colum1})
-        Me.surpen_fai_datalist1.DataSource = Me.SurpenfaitblBindingSource
-        Me.surpen_fai_datalist1.Location = New System.Drawing.Point(6, 179)
-        Me.surpen_fai_datalist1.Name = "surpen_fai_datalist1"
-        Me.surpen_fai_datalist1.RowTemplate.Height = 21
-        Me.surpen_fai_datalist1.Size = New System.Drawing.Size(963, 130)
-        Me.surpen_fai_datalist1.TabIndex = 4
-        '
-        'surpenfai_fsno_colum1
-        '
-        Me.surpenfai_fsno_colum1.DataPropertyName = "surpen_fai_fs_no"
-        Me.surpenfai_fsno_colum1.HeaderText = "対象者"
-        Me.surpenfai_fsno_colum1.Name = "surpenfai_fsno_colum1"
-        Me.surpenfai_fsno_colum1.Width = 60
-        '
-        'surpenfai_monaveearn_colum1
-        '
-        Me.surpenfai_monaveearn_colum1.DataPropertyName = "mon_ave_earn"
-        Me.surpenfai_monaveearn_colum1.HeaderText = "平均標準報酬月額"
-        Me.surpenfai_monaveearn_colum1.Name = "surpenfai_monaveearn_colum1"
-        Me.surpenfai_monaveearn_colum1.Width = 110
-        '
-        'surpenfai_inspension_colum1
-        '
-        Me.surpenfai_inspension_colum1.DataPropertyName = "ins_pension_age"
-        Me.surpenfai_inspension_colum1.HeaderText = "被保険者期間"
-        Me.surpenfai_inspension_colum1.Name = "surpenfai_inspension_colum1"
-        Me.surpenfai_inspension_colum1.Width = 90
-        '
-        'mon_ave_earn2
-        '
-        Me.mon_ave_earn2.DataPropertyName = "mon_ave_earn2"
-        Me.mon_ave_earn2.HeaderText = "平均標準報酬額"
-        Me.mon_ave_earn2.Name = "mon_ave_earn2"
-        Me.mon_ave_earn2.Width = 102
-        '
-        'ins_pension_age2
-        '
-        Me.ins_pension_age2.DataPropertyName = "ins_pension_age2"
-        Me.ins_pension_age2.HeaderText = "被保険者期間2"
-        Me.ins_pension_age2.Name = "ins_pension_age2"
-        Me.ins_pension_age2.Width = 96
-        '
-        'surpenfai_taxable_colum1
-        '
-        Me.surpenfai_taxable_colum1.DataSource = Me.YesnomstBindingSource
-        Me.surpenfai_taxable_colum1.DataPropertyName = "taxable"
-        Me.surpenfai_taxable_colum1.DisplayMember = "yesno"
-        Me.surpenfai_taxable_colum1.HeaderText = "課税"
-        Me.surpenfai_taxable_colum1.Name = "surpenfai_taxable_colum1"
-        Me.surpenfai_taxable_colum1.ValueMember = "yesno"
-        Me.surpenfai_taxable_colum1.Width = 60
-        '
-        'DataGridViewTextBoxColumn28
-        '
-        Me.DataGridViewTextBoxColumn28.DataPropertyName = "slide_rate"
-        Me.DataGridViewTextBoxColumn28.HeaderText = "スライド率"
-        Me.DataGridViewTextBoxColumn28.Name = "DataGridViewTextBoxColumn28"
-        Me.DataGridViewTextBoxColumn28.Width = 78
-        '
-        'surpenfai_family_no_colum1
-        '
-        Me.surpenfai_family_no_colum1.DataPropertyName = "family_no"
-        Me.surpenfai_family_no_colum1.HeaderText = "family_no"
-        Me.surpenfai_family_no_colum1.Name = "surpenfai_family_no_colum1"
-        Me.surpenfai_family_no_colum1.Visible = False
-        '
-        'surpenfai_fami_pat_no_colum1
-        '
-        Me.surpenfai_fami_pat_no_colum1.DataPropertyName = "fami_pat_no"
-        Me.surpenfai_fami_pat_no_colum1.HeaderText = "fami_pat_no"
-        Me.surpenfai_fami_pat_no_colum1.Name = "surpenfai_fami_pat_no_colum1"
-        Me.surpenfai_fami_pat_no_colum1.Visible = False
-        '
-        'surpenfai_surpen_fai_no_colum1
-        '
-        Me.surpenfai_surpen_fai_no_colum1.DataPropertyName = "surpen_fai_no"
-        Me.surpenfai_surpen_fai_no_colum1.HeaderText = "surpen_fai_no"
-        Me.surpenfai_surpen_fai_no_colum1.Name = "surpenfai_surpen_fai_no_colum1"
-        Me.surpenfai_surpen_fai_no_colum1.Visible = False
-        '
-        'surpen_fai_end_panel
-        '
-        Me.surpen_fai_end_panel.Location = New System.Drawing.Point(3, 326)
-        Me.surpen_fai_end_panel.Name = "surpen_fai_end_panel"
-        Me.surpen_fai_end_panel.Size = New System.Drawing.Size(975, 2)
-        Me.surpen_fai_end_panel.TabIndex = 1
-        '
-        'bus_bene_group
-        '
-        Me.bus_bene_group.Controls.Add(Me.bus_bene_chk)
-        Me.bus_bene_group.Controls.Add(Me.TableLayoutPanel3)
-        Me.bus_bene_group.Controls.Add(Me.Panel130)
-        Me.bus_bene_group.Controls.Add(Me.bus_bene_panel)
-        Me.bus_bene_group.Controls.Add(Me.bus_bene_panel2)
-        Me.bus_bene_group.Location = New System.Drawing.Point(3, 332)
-        Me.bus_bene_group.Name = "bus_bene_group"
-        Me.bus_bene_group.Size = New System.Drawing.Size(975, 120)
-        Me.bus_bene_group.TabIndex = 2
-        Me.bus_bene_group.TabStop = False
-        Me.bus_bene_group.Text = " 企業手当て "
-        '
-        'bus_bene_chk
-        '
-        Me.bus_bene_chk.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Fampattblf1BindingSource, "bus_bene_chk", True))
-        Me.bus_bene_chk.AutoSize = True
-        Me.bus_bene_chk.Location = New System.Drawing.Point(6, 20)
-        Me.bus_bene_chk.Name = "bus_bene_chk"
-        Me.bus_bene_chk.Size = New System.Drawing.Size(65, 16)
-        Me.bus_bene_chk.TabIndex = 0
-        Me.bus_bene_chk.Text = "該当なし"
-        Me.bus_bene_chk.UseVisualStyleBackColor = True
-        '
-        'TableLayoutPanel3
-        '
-        Me.TableLayoutPanel3.ColumnCount = 8
-        Me.TableLayoutPanel3.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 57.0!))
-        Me.TableLayoutPanel3.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 110.0!))
-        Me.TableLayoutPanel3.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 110.0!))
-        Me.TableLayoutPanel3.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 110.0!))
-        Me.TableLayoutPanel3.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 110.0!))
-        Me.TableLayoutPanel3.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 110.0!))
-        Me.TableLayoutPanel3.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 110.0!))
-        Me.TableLayoutPanel3.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 110.0!))
-        Me.TableLayoutPanel3.Controls.Add(Me.Bus_bene_fs_no_label, 1, 0)
-        Me.TableLayoutPanel3.Controls.Add(Me.Death_retire_20_label, 2, 0)
-        Me.TableLayoutPanel3.Controls.Add(Me.Death_retire_30_label, 3, 0)
-        Me.TableLayoutPanel3.Controls.Add(Me.Death_retire_40_label, 4, 0)
-        Me.TableLayoutPanel3.Controls.Add(Me.Death_retire_50_label, 5, 0)
-        Me.TableLayoutPanel3.Controls.Add(Me.Bedrid_yea_val_label, 6, 0)
-        Me.TableLayoutPanel3.Controls.Add(Me.Bedrid_bene_year_label, 7, 0)
-        Me.TableLayoutPanel3.RowCount = 1
-        Me.TableLayoutPanel3.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 16.0!))
-        Me.TableLayoutPanel3.Location = New System.Drawing.Point(6, 38)
-        Me.TableLayoutPanel3.Name = "TableLayoutPanel3"
-        Me.TableLayoutPanel3.Size = New System.Drawing.Size(963, 16)
-        Me.TableLayoutPanel3.TabIndex = 1
-        '
-        'Bus_bene_fs_no_label
-        '
-        Me.Bus_bene_fs_no_label.AutoSize = True
-        Me.Bus_bene_fs_no_label.Location = New System.Drawing.Point(60, 2)
-        Me.Bus_bene_fs_no_label.Name = "Bus_bene_fs_no_label"
-        Me.Bus_bene_fs_no_label.Size = New System.Drawing.Size(108, 12)
-        Me.Bus_bene_fs_no_label.TabIndex = 0
-        Me.Bus_bene_fs_no_label.Text = "対象者"
-        '
-        'Death_retire_20_label
-        '
-        Me.Death_retire_20_label.AutoSize = True
-        Me.Death_retire_20_label.Location = New System.Drawing.Point(170, 2)
-        Me.Death_retire_20_label.Name = "Death_retire_20_label"
-        Me.Death_retire_20_label.Size = New System.Drawing.Size(108, 12)
-        Me.Death_retire_20_label.TabIndex = 1
-        Me.Death_retire_20_label.Text = "死亡退職金（20代）"
-        '
-        'Death_retire_30_label
-        '
-        Me.Death_retire_30_label.AutoSize = True
-        Me.Death_retire_30_label.Location = New System.Drawing.Point(280, 2)
-        Me.Death_retire_30_label.Name = "Death_retire_30_label"
-        Me.Death_retire_30_label.Size = New System.Drawing.Size(108, 12)
-        Me.Death_retire_30_label.TabIndex = 2
-        Me.Death_retire_30_label.Text = "死亡退職金（30代）"
-        '
-        'Death_retire_40_label
-        '
-        Me.Death_retire_40_label.AutoSize = True
-        Me.Death_retire_40_label.Location = New System.Drawing.Point(390, 2)
-        Me.Death_retire_40_label.Name = "Death_retire_40_label"
-        Me.Death_retire_40_label.Size = New System.Drawing.Size(108, 12)
-        Me.Death_retire_40_label.TabIndex = 3
-        Me.Death_retire_40_label.Text = "死亡退職金（40代）"
-        '
-        'Death_retire_50_label
-        '
-        Me.Death_retire_50_label.AutoSize = True
-        Me.Death_retire_50_label.Location = New System.Drawing.Point(500, 2)
-        Me.Death_retire_50_label.Name = "Death_retire_50_label"
-        Me.Death_retire_50_label.Size = New System.Drawing.Size(108, 12)
-        Me.Death_retire_50_label.TabIndex = 4
-        Me.Death_retire_50_label.Text = "死亡退職金（50代）"
     End Sub
 
 End Class

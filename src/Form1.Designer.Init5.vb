@@ -7,6 +7,301 @@ Partial Class Form1
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponentPart5()
         '
+        'retirement2_btn
+        '
+        Me.retirement2_btn.Location = New System.Drawing.Point(193, 18)
+        Me.retirement2_btn.Name = "retirement2_btn"
+        Me.retirement2_btn.Size = New System.Drawing.Size(122, 23)
+        Me.retirement2_btn.TabIndex = 2
+        Me.retirement2_btn.Text = "年金計算（配偶者）"
+        Me.retirement2_btn.UseVisualStyleBackColor = True
+        '
+        'surpen_fai_datalist2
+        '
+        Me.surpen_fai_datalist2.AllowUserToResizeRows = False
+        Me.surpen_fai_datalist2.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.surpen_fai_datalist2.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.surpenfai_fsno_colum2, Me.surpenfai_monaveearn_colum2, Me.surpenfai_inspensionage_colum2, Me.DataGridViewTextBoxColumn13, Me.DataGridViewTextBoxColumn14, Me.surpenfai_taxable_colum2, Me.DataGridViewTextBoxColumn29, Me.surpenfai_family_no_colum2, Me.surpenfai_fami_pat_no_colum2, Me.surpenfai_surpen_fai_no_colum2, Me.IdDataGridViewTextBoxColumn4})
+        Me.surpen_fai_datalist2.DataSource = Me.Surpenfaitbl1BindingSource
+        Me.surpen_fai_datalist2.Location = New System.Drawing.Point(6, 45)
+        Me.surpen_fai_datalist2.Name = "surpen_fai_datalist2"
+        Me.surpen_fai_datalist2.RowTemplate.Height = 21
+        Me.surpen_fai_datalist2.Size = New System.Drawing.Size(963, 130)
+        Me.surpen_fai_datalist2.TabIndex = 3
+        '
+        'surpenfai_fsno_colum2
+        '
+        Me.surpenfai_fsno_colum2.DataPropertyName = "surpen_fai_fs_no"
+        Me.surpenfai_fsno_colum2.HeaderText = "対象者"
+        Me.surpenfai_fsno_colum2.Name = "surpenfai_fsno_colum2"
+        Me.surpenfai_fsno_colum2.Width = 60
+        '
+        'surpenfai_monaveearn_colum2
+        '
+        Me.surpenfai_monaveearn_colum2.DataPropertyName = "mon_ave_earn"
+        Me.surpenfai_monaveearn_colum2.HeaderText = "平均標準報酬月額"
+        Me.surpenfai_monaveearn_colum2.Name = "surpenfai_monaveearn_colum2"
+        Me.surpenfai_monaveearn_colum2.Width = 110
+        '
+        'surpenfai_inspensionage_colum2
+        '
+        Me.surpenfai_inspensionage_colum2.DataPropertyName = "ins_pension_age"
+        Me.surpenfai_inspensionage_colum2.HeaderText = "被保険者期間"
+        Me.surpenfai_inspensionage_colum2.Name = "surpenfai_inspensionage_colum2"
+        Me.surpenfai_inspensionage_colum2.Width = 90
+        '
+        'DataGridViewTextBoxColumn13
+        '
+        Me.DataGridViewTextBoxColumn13.DataPropertyName = "mon_ave_earn2"
+        Me.DataGridViewTextBoxColumn13.HeaderText = "平均標準報酬額"
+        Me.DataGridViewTextBoxColumn13.Name = "DataGridViewTextBoxColumn13"
+        Me.DataGridViewTextBoxColumn13.Width = 102
+        '
+        'DataGridViewTextBoxColumn14
+        '
+        Me.DataGridViewTextBoxColumn14.DataPropertyName = "ins_pension_age2"
+        Me.DataGridViewTextBoxColumn14.HeaderText = "被保険者期間２"
+        Me.DataGridViewTextBoxColumn14.Name = "DataGridViewTextBoxColumn14"
+        Me.DataGridViewTextBoxColumn14.Width = 102
+        '
+        'surpenfai_taxable_colum2
+        '
+        Me.surpenfai_taxable_colum2.DataSource = Me.YesnomstBindingSource
+        Me.surpenfai_taxable_colum2.DataPropertyName = "taxable"
+        Me.surpenfai_taxable_colum2.DisplayMember = "yesno"
+        Me.surpenfai_taxable_colum2.HeaderText = "課税区分"
+        Me.surpenfai_taxable_colum2.Name = "surpenfai_taxable_colum2"
+        Me.surpenfai_taxable_colum2.ValueMember = "yesno"
+        Me.surpenfai_taxable_colum2.Width = 66
+        '
+        'DataGridViewTextBoxColumn29
+        '
+        Me.DataGridViewTextBoxColumn29.DataPropertyName = "slide_rate"
+        Me.DataGridViewTextBoxColumn29.HeaderText = "スライド率"
+        Me.DataGridViewTextBoxColumn29.Name = "DataGridViewTextBoxColumn29"
+        Me.DataGridViewTextBoxColumn29.Width = 78
+        '
+        'surpenfai_family_no_colum2
+        '
+        Me.surpenfai_family_no_colum2.DataPropertyName = "family_no"
+        Me.surpenfai_family_no_colum2.HeaderText = "family_no"
+        Me.surpenfai_family_no_colum2.Name = "surpenfai_family_no_colum2"
+        Me.surpenfai_family_no_colum2.Visible = False
+        '
+        'surpenfai_fami_pat_no_colum2
+        '
+        Me.surpenfai_fami_pat_no_colum2.DataPropertyName = "fami_pat_no"
+        Me.surpenfai_fami_pat_no_colum2.HeaderText = "fami_pat_no"
+        Me.surpenfai_fami_pat_no_colum2.Name = "surpenfai_fami_pat_no_colum2"
+        Me.surpenfai_fami_pat_no_colum2.Visible = False
+        '
+        'surpenfai_surpen_fai_no_colum2
+        '
+        Me.surpenfai_surpen_fai_no_colum2.DataPropertyName = "surpen_fai_no"
+        Me.surpenfai_surpen_fai_no_colum2.HeaderText = "surpen_fai_no"
+        Me.surpenfai_surpen_fai_no_colum2.Name = "surpenfai_surpen_fai_no_colum2"
+        Me.surpenfai_surpen_fai_no_colum2.Visible = False
+        '
+        'IdDataGridViewTextBoxColumn4
+        '
+        Me.IdDataGridViewTextBoxColumn4.DataPropertyName = "id"
+        Me.IdDataGridViewTextBoxColumn4.HeaderText = "id"
+        Me.IdDataGridViewTextBoxColumn4.Name = "IdDataGridViewTextBoxColumn4"
+        Me.IdDataGridViewTextBoxColumn4.Visible = False
+        '
+        'surpen_fai_datalist1
+        '
+        Me.surpen_fai_datalist1.AllowUserToResizeRows = False
+        Me.surpen_fai_datalist1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.surpen_fai_datalist1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.surpenfai_fsno_colum1, Me.surpenfai_monaveearn_colum1, Me.surpenfai_inspension_colum1, Me.mon_ave_earn2, Me.ins_pension_age2, Me.surpenfai_taxable_colum1, Me.DataGridViewTextBoxColumn28, Me.surpenfai_family_no_colum1, Me.surpenfai_fami_pat_no_colum1, Me.surpenfai_surpen_fai_no_colum1, Me.IdDataGridViewTextBoxColumn5})
+        Me.surpen_fai_datalist1.DataSource = Me.SurpenfaitblBindingSource
+        Me.surpen_fai_datalist1.Location = New System.Drawing.Point(6, 179)
+        Me.surpen_fai_datalist1.Name = "surpen_fai_datalist1"
+        Me.surpen_fai_datalist1.RowTemplate.Height = 21
+        Me.surpen_fai_datalist1.Size = New System.Drawing.Size(963, 130)
+        Me.surpen_fai_datalist1.TabIndex = 4
+        '
+        'surpenfai_fsno_colum1
+        '
+        Me.surpenfai_fsno_colum1.DataPropertyName = "surpen_fai_fs_no"
+        Me.surpenfai_fsno_colum1.HeaderText = "対象者"
+        Me.surpenfai_fsno_colum1.Name = "surpenfai_fsno_colum1"
+        Me.surpenfai_fsno_colum1.Width = 60
+        '
+        'surpenfai_monaveearn_colum1
+        '
+        Me.surpenfai_monaveearn_colum1.DataPropertyName = "mon_ave_earn"
+        Me.surpenfai_monaveearn_colum1.HeaderText = "平均標準報酬月額"
+        Me.surpenfai_monaveearn_colum1.Name = "surpenfai_monaveearn_colum1"
+        Me.surpenfai_monaveearn_colum1.Width = 110
+        '
+        'surpenfai_inspension_colum1
+        '
+        Me.surpenfai_inspension_colum1.DataPropertyName = "ins_pension_age"
+        Me.surpenfai_inspension_colum1.HeaderText = "被保険者期間"
+        Me.surpenfai_inspension_colum1.Name = "surpenfai_inspension_colum1"
+        Me.surpenfai_inspension_colum1.Width = 90
+        '
+        'mon_ave_earn2
+        '
+        Me.mon_ave_earn2.DataPropertyName = "mon_ave_earn2"
+        Me.mon_ave_earn2.HeaderText = "平均標準報酬額"
+        Me.mon_ave_earn2.Name = "mon_ave_earn2"
+        Me.mon_ave_earn2.Width = 102
+        '
+        'ins_pension_age2
+        '
+        Me.ins_pension_age2.DataPropertyName = "ins_pension_age2"
+        Me.ins_pension_age2.HeaderText = "被保険者期間２"
+        Me.ins_pension_age2.Name = "ins_pension_age2"
+        Me.ins_pension_age2.Width = 102
+        '
+        'surpenfai_taxable_colum1
+        '
+        Me.surpenfai_taxable_colum1.DataSource = Me.YesnomstBindingSource
+        Me.surpenfai_taxable_colum1.DataPropertyName = "taxable"
+        Me.surpenfai_taxable_colum1.DisplayMember = "yesno"
+        Me.surpenfai_taxable_colum1.HeaderText = "課税区分"
+        Me.surpenfai_taxable_colum1.Name = "surpenfai_taxable_colum1"
+        Me.surpenfai_taxable_colum1.ValueMember = "yesno"
+        Me.surpenfai_taxable_colum1.Width = 66
+        '
+        'DataGridViewTextBoxColumn28
+        '
+        Me.DataGridViewTextBoxColumn28.DataPropertyName = "slide_rate"
+        Me.DataGridViewTextBoxColumn28.HeaderText = "スライド率"
+        Me.DataGridViewTextBoxColumn28.Name = "DataGridViewTextBoxColumn28"
+        Me.DataGridViewTextBoxColumn28.Width = 78
+        '
+        'surpenfai_family_no_colum1
+        '
+        Me.surpenfai_family_no_colum1.DataPropertyName = "family_no"
+        Me.surpenfai_family_no_colum1.HeaderText = "family_no"
+        Me.surpenfai_family_no_colum1.Name = "surpenfai_family_no_colum1"
+        Me.surpenfai_family_no_colum1.Visible = False
+        '
+        'surpenfai_fami_pat_no_colum1
+        '
+        Me.surpenfai_fami_pat_no_colum1.DataPropertyName = "fami_pat_no"
+        Me.surpenfai_fami_pat_no_colum1.HeaderText = "fami_pat_no"
+        Me.surpenfai_fami_pat_no_colum1.Name = "surpenfai_fami_pat_no_colum1"
+        Me.surpenfai_fami_pat_no_colum1.Visible = False
+        '
+        'surpenfai_surpen_fai_no_colum1
+        '
+        Me.surpenfai_surpen_fai_no_colum1.DataPropertyName = "surpen_fai_no"
+        Me.surpenfai_surpen_fai_no_colum1.HeaderText = "surpen_fai_no"
+        Me.surpenfai_surpen_fai_no_colum1.Name = "surpenfai_surpen_fai_no_colum1"
+        Me.surpenfai_surpen_fai_no_colum1.Visible = False
+        '
+        'IdDataGridViewTextBoxColumn5
+        '
+        Me.IdDataGridViewTextBoxColumn5.DataPropertyName = "id"
+        Me.IdDataGridViewTextBoxColumn5.HeaderText = "id"
+        Me.IdDataGridViewTextBoxColumn5.Name = "IdDataGridViewTextBoxColumn5"
+        Me.IdDataGridViewTextBoxColumn5.Visible = False
+        '
+        'surpen_fai_end_panel
+        '
+        Me.surpen_fai_end_panel.Location = New System.Drawing.Point(3, 326)
+        Me.surpen_fai_end_panel.Name = "surpen_fai_end_panel"
+        Me.surpen_fai_end_panel.Size = New System.Drawing.Size(975, 2)
+        Me.surpen_fai_end_panel.TabIndex = 1
+        '
+        'bus_bene_group
+        '
+        Me.bus_bene_group.Controls.Add(Me.bus_bene_chk)
+        Me.bus_bene_group.Controls.Add(Me.TableLayoutPanel3)
+        Me.bus_bene_group.Controls.Add(Me.Panel130)
+        Me.bus_bene_group.Controls.Add(Me.bus_bene_panel)
+        Me.bus_bene_group.Controls.Add(Me.bus_bene_panel2)
+        Me.bus_bene_group.Location = New System.Drawing.Point(3, 332)
+        Me.bus_bene_group.Name = "bus_bene_group"
+        Me.bus_bene_group.Size = New System.Drawing.Size(975, 120)
+        Me.bus_bene_group.TabIndex = 2
+        Me.bus_bene_group.TabStop = False
+        Me.bus_bene_group.Text = " 企業手当て "
+        '
+        'bus_bene_chk
+        '
+        Me.bus_bene_chk.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Fampattblf1BindingSource, "bus_bene_chk", True))
+        Me.bus_bene_chk.AutoSize = True
+        Me.bus_bene_chk.Location = New System.Drawing.Point(6, 20)
+        Me.bus_bene_chk.Name = "bus_bene_chk"
+        Me.bus_bene_chk.Size = New System.Drawing.Size(65, 16)
+        Me.bus_bene_chk.TabIndex = 0
+        Me.bus_bene_chk.Text = "該当なし"
+        Me.bus_bene_chk.UseVisualStyleBackColor = True
+        '
+        'TableLayoutPanel3
+        '
+        Me.TableLayoutPanel3.ColumnCount = 8
+        Me.TableLayoutPanel3.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 57.0!))
+        Me.TableLayoutPanel3.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 110.0!))
+        Me.TableLayoutPanel3.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 110.0!))
+        Me.TableLayoutPanel3.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 110.0!))
+        Me.TableLayoutPanel3.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 110.0!))
+        Me.TableLayoutPanel3.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 110.0!))
+        Me.TableLayoutPanel3.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 110.0!))
+        Me.TableLayoutPanel3.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 110.0!))
+        Me.TableLayoutPanel3.Controls.Add(Me.Bus_bene_fs_no_label, 1, 0)
+        Me.TableLayoutPanel3.Controls.Add(Me.Death_retire_20_label, 2, 0)
+        Me.TableLayoutPanel3.Controls.Add(Me.Death_retire_30_label, 3, 0)
+        Me.TableLayoutPanel3.Controls.Add(Me.Death_retire_40_label, 4, 0)
+        Me.TableLayoutPanel3.Controls.Add(Me.Death_retire_50_label, 5, 0)
+        Me.TableLayoutPanel3.Controls.Add(Me.Bedrid_yea_val_label, 6, 0)
+        Me.TableLayoutPanel3.Controls.Add(Me.Bedrid_bene_year_label, 7, 0)
+        Me.TableLayoutPanel3.RowCount = 1
+        Me.TableLayoutPanel3.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 16.0!))
+        Me.TableLayoutPanel3.Location = New System.Drawing.Point(6, 38)
+        Me.TableLayoutPanel3.Name = "TableLayoutPanel3"
+        Me.TableLayoutPanel3.Size = New System.Drawing.Size(963, 16)
+        Me.TableLayoutPanel3.TabIndex = 1
+        '
+        'Bus_bene_fs_no_label
+        '
+        Me.Bus_bene_fs_no_label.AutoSize = True
+        Me.Bus_bene_fs_no_label.Location = New System.Drawing.Point(60, 2)
+        Me.Bus_bene_fs_no_label.Name = "Bus_bene_fs_no_label"
+        Me.Bus_bene_fs_no_label.Size = New System.Drawing.Size(108, 12)
+        Me.Bus_bene_fs_no_label.TabIndex = 0
+        Me.Bus_bene_fs_no_label.Text = "対象者"
+        '
+        'Death_retire_20_label
+        '
+        Me.Death_retire_20_label.AutoSize = True
+        Me.Death_retire_20_label.Location = New System.Drawing.Point(170, 2)
+        Me.Death_retire_20_label.Name = "Death_retire_20_label"
+        Me.Death_retire_20_label.Size = New System.Drawing.Size(108, 12)
+        Me.Death_retire_20_label.TabIndex = 1
+        Me.Death_retire_20_label.Text = "死亡退職金（20代）"
+        '
+        'Death_retire_30_label
+        '
+        Me.Death_retire_30_label.AutoSize = True
+        Me.Death_retire_30_label.Location = New System.Drawing.Point(280, 2)
+        Me.Death_retire_30_label.Name = "Death_retire_30_label"
+        Me.Death_retire_30_label.Size = New System.Drawing.Size(108, 12)
+        Me.Death_retire_30_label.TabIndex = 2
+        Me.Death_retire_30_label.Text = "死亡退職金（30代）"
+        '
+        'Death_retire_40_label
+        '
+        Me.Death_retire_40_label.AutoSize = True
+        Me.Death_retire_40_label.Location = New System.Drawing.Point(390, 2)
+        Me.Death_retire_40_label.Name = "Death_retire_40_label"
+        Me.Death_retire_40_label.Size = New System.Drawing.Size(108, 12)
+        Me.Death_retire_40_label.TabIndex = 3
+        Me.Death_retire_40_label.Text = "死亡退職金（40代）"
+        '
+        'Death_retire_50_label
+        '
+        Me.Death_retire_50_label.AutoSize = True
+        Me.Death_retire_50_label.Location = New System.Drawing.Point(500, 2)
+        Me.Death_retire_50_label.Name = "Death_retire_50_label"
+        Me.Death_retire_50_label.Size = New System.Drawing.Size(108, 12)
+        Me.Death_retire_50_label.TabIndex = 4
+        Me.Death_retire_50_label.Text = "死亡退職金（50代）"
+        '
         'Bedrid_yea_val_label
         '
         Me.Bedrid_yea_val_label.AutoSize = True
@@ -247,16 +542,16 @@ Partial Class Form1
         'emeloan_nominee_colum
         '
         Me.emeloan_nominee_colum.DataPropertyName = "nominee"
-        Me.emeloan_nominee_colum.HeaderText = "名義"
+        Me.emeloan_nominee_colum.HeaderText = "名義人"
         Me.emeloan_nominee_colum.Name = "emeloan_nominee_colum"
         Me.emeloan_nominee_colum.Width = 60
         '
         'emeloan_originalloan_colum
         '
         Me.emeloan_originalloan_colum.DataPropertyName = "original_loan"
-        Me.emeloan_originalloan_colum.HeaderText = "借入額"
+        Me.emeloan_originalloan_colum.HeaderText = "当初借入額"
         Me.emeloan_originalloan_colum.Name = "emeloan_originalloan_colum"
-        Me.emeloan_originalloan_colum.Width = 60
+        Me.emeloan_originalloan_colum.Width = 78
         '
         'emeloan_lender_colum
         '
@@ -278,9 +573,9 @@ Partial Class Form1
         'emeloan_borrowrate_colum
         '
         Me.emeloan_borrowrate_colum.DataPropertyName = "borrow_rate"
-        Me.emeloan_borrowrate_colum.HeaderText = "金利"
+        Me.emeloan_borrowrate_colum.HeaderText = "借入金利"
         Me.emeloan_borrowrate_colum.Name = "emeloan_borrowrate_colum"
-        Me.emeloan_borrowrate_colum.Width = 60
+        Me.emeloan_borrowrate_colum.Width = 66
         '
         'emeloan_repaystart_colum
         '
@@ -308,40 +603,40 @@ Partial Class Form1
         Me.emeloan_selshouldselmno_colum.DataSource = Me.IfselmstBindingSource
         Me.emeloan_selshouldselmno_colum.DataPropertyName = "sel_should_sel_mno"
         Me.emeloan_selshouldselmno_colum.DisplayMember = "if_sel_name"
-        Me.emeloan_selshouldselmno_colum.HeaderText = "本万が一"
+        Me.emeloan_selshouldselmno_colum.HeaderText = "本人万が一"
         Me.emeloan_selshouldselmno_colum.Name = "emeloan_selshouldselmno_colum"
         Me.emeloan_selshouldselmno_colum.ValueMember = "if_sel_name"
-        Me.emeloan_selshouldselmno_colum.Width = 66
+        Me.emeloan_selshouldselmno_colum.Width = 78
         '
         'emeloan_sposhouldselmno_colum
         '
         Me.emeloan_sposhouldselmno_colum.DataSource = Me.IfselmstBindingSource
         Me.emeloan_sposhouldselmno_colum.DataPropertyName = "spo_should_sel_mno"
         Me.emeloan_sposhouldselmno_colum.DisplayMember = "if_sel_name"
-        Me.emeloan_sposhouldselmno_colum.HeaderText = "配万が一"
+        Me.emeloan_sposhouldselmno_colum.HeaderText = "配偶者万が一"
         Me.emeloan_sposhouldselmno_colum.Name = "emeloan_sposhouldselmno_colum"
         Me.emeloan_sposhouldselmno_colum.ValueMember = "if_sel_name"
-        Me.emeloan_sposhouldselmno_colum.Width = 66
+        Me.emeloan_sposhouldselmno_colum.Width = 90
         '
         'emeloan_selincapselmno_colum
         '
         Me.emeloan_selincapselmno_colum.DataSource = Me.IfselmstBindingSource
         Me.emeloan_selincapselmno_colum.DataPropertyName = "sel_incap_sel_mno"
         Me.emeloan_selincapselmno_colum.DisplayMember = "if_sel_name"
-        Me.emeloan_selincapselmno_colum.HeaderText = "本就労不能"
+        Me.emeloan_selincapselmno_colum.HeaderText = "本人就労不能"
         Me.emeloan_selincapselmno_colum.Name = "emeloan_selincapselmno_colum"
         Me.emeloan_selincapselmno_colum.ValueMember = "if_sel_name"
-        Me.emeloan_selincapselmno_colum.Width = 78
+        Me.emeloan_selincapselmno_colum.Width = 90
         '
         'emeloan_spoincapselmno_colum
         '
         Me.emeloan_spoincapselmno_colum.DataSource = Me.IfselmstBindingSource
         Me.emeloan_spoincapselmno_colum.DataPropertyName = "spo_incap_sel_mno"
         Me.emeloan_spoincapselmno_colum.DisplayMember = "if_sel_name"
-        Me.emeloan_spoincapselmno_colum.HeaderText = "配就労不能"
+        Me.emeloan_spoincapselmno_colum.HeaderText = "配偶者就労不能"
         Me.emeloan_spoincapselmno_colum.Name = "emeloan_spoincapselmno_colum"
         Me.emeloan_spoincapselmno_colum.ValueMember = "if_sel_name"
-        Me.emeloan_spoincapselmno_colum.Width = 78
+        Me.emeloan_spoincapselmno_colum.Width = 102
         '
         'IdDataGridViewTextBoxColumn20
         '
@@ -416,9 +711,9 @@ Partial Class Form1
         'emelifeins_licompanymno_colum
         '
         Me.emelifeins_licompanymno_colum.DataPropertyName = "li_company_mno"
-        Me.emelifeins_licompanymno_colum.HeaderText = "保険会社"
+        Me.emelifeins_licompanymno_colum.HeaderText = "保険会社名"
         Me.emelifeins_licompanymno_colum.Name = "emelifeins_licompanymno_colum"
-        Me.emelifeins_licompanymno_colum.Width = 66
+        Me.emelifeins_licompanymno_colum.Width = 78
         '
         'emelifeins_litypemno_colum
         '
@@ -494,9 +789,9 @@ Partial Class Form1
         'emelifeins_securityamount_colum
         '
         Me.emelifeins_securityamount_colum.DataPropertyName = "security_amount"
-        Me.emelifeins_securityamount_colum.HeaderText = "保障額"
+        Me.emelifeins_securityamount_colum.HeaderText = "保険金額"
         Me.emelifeins_securityamount_colum.Name = "emelifeins_securityamount_colum"
-        Me.emelifeins_securityamount_colum.Width = 60
+        Me.emelifeins_securityamount_colum.Width = 66
         '
         'emelifeins_annualpremium_colum
         '
@@ -510,40 +805,40 @@ Partial Class Form1
         Me.emelifeins_selshouldselmno_colum.DataSource = Me.IfselmstBindingSource
         Me.emelifeins_selshouldselmno_colum.DataPropertyName = "sel_should_sel_mno"
         Me.emelifeins_selshouldselmno_colum.DisplayMember = "if_sel_name"
-        Me.emelifeins_selshouldselmno_colum.HeaderText = "本万が一"
+        Me.emelifeins_selshouldselmno_colum.HeaderText = "本人万が一"
         Me.emelifeins_selshouldselmno_colum.Name = "emelifeins_selshouldselmno_colum"
         Me.emelifeins_selshouldselmno_colum.ValueMember = "if_sel_name"
-        Me.emelifeins_selshouldselmno_colum.Width = 66
+        Me.emelifeins_selshouldselmno_colum.Width = 78
         '
         'emelifeins_sposhouldselmno_colum
         '
         Me.emelifeins_sposhouldselmno_colum.DataSource = Me.IfselmstBindingSource
         Me.emelifeins_sposhouldselmno_colum.DataPropertyName = "spo_should_sel_mno"
         Me.emelifeins_sposhouldselmno_colum.DisplayMember = "if_sel_name"
-        Me.emelifeins_sposhouldselmno_colum.HeaderText = "配万が一"
+        Me.emelifeins_sposhouldselmno_colum.HeaderText = "配偶者万が一"
         Me.emelifeins_sposhouldselmno_colum.Name = "emelifeins_sposhouldselmno_colum"
         Me.emelifeins_sposhouldselmno_colum.ValueMember = "if_sel_name"
-        Me.emelifeins_sposhouldselmno_colum.Width = 66
+        Me.emelifeins_sposhouldselmno_colum.Width = 90
         '
         'emelifeins_seleincapselmno_colum
         '
         Me.emelifeins_seleincapselmno_colum.DataSource = Me.IfselmstBindingSource
         Me.emelifeins_seleincapselmno_colum.DataPropertyName = "sel_incap_sel_mno"
         Me.emelifeins_seleincapselmno_colum.DisplayMember = "if_sel_name"
-        Me.emelifeins_seleincapselmno_colum.HeaderText = "本就労不能"
+        Me.emelifeins_seleincapselmno_colum.HeaderText = "本人就労不能"
         Me.emelifeins_seleincapselmno_colum.Name = "emelifeins_seleincapselmno_colum"
         Me.emelifeins_seleincapselmno_colum.ValueMember = "if_sel_name"
-        Me.emelifeins_seleincapselmno_colum.Width = 78
+        Me.emelifeins_seleincapselmno_colum.Width = 90
         '
         'emelifeins_spoincapselmno_colum
         '
         Me.emelifeins_spoincapselmno_colum.DataSource = Me.IfselmstBindingSource
         Me.emelifeins_spoincapselmno_colum.DataPropertyName = "spo_incap_sel_mno"
         Me.emelifeins_spoincapselmno_colum.DisplayMember = "if_sel_name"
-        Me.emelifeins_spoincapselmno_colum.HeaderText = "配就労不能"
+        Me.emelifeins_spoincapselmno_colum.HeaderText = "配偶者就労不能"
         Me.emelifeins_spoincapselmno_colum.Name = "emelifeins_spoincapselmno_colum"
         Me.emelifeins_spoincapselmno_colum.ValueMember = "if_sel_name"
-        Me.emelifeins_spoincapselmno_colum.Width = 78
+        Me.emelifeins_spoincapselmno_colum.Width = 102
         '
         'IdDataGridViewTextBoxColumn19
         '
@@ -658,9 +953,9 @@ Partial Class Form1
         'emedamageins_dacompanymno_colum
         '
         Me.emedamageins_dacompanymno_colum.DataPropertyName = "da_company_mno"
-        Me.emedamageins_dacompanymno_colum.HeaderText = "保険会社"
+        Me.emedamageins_dacompanymno_colum.HeaderText = "保険会社名"
         Me.emedamageins_dacompanymno_colum.Name = "emedamageins_dacompanymno_colum"
-        Me.emedamageins_dacompanymno_colum.Width = 66
+        Me.emedamageins_dacompanymno_colum.Width = 78
         '
         'emedamageins_datypemno_colum
         '
@@ -733,9 +1028,9 @@ Partial Class Form1
         'emedamageins_securityamount_colum
         '
         Me.emedamageins_securityamount_colum.DataPropertyName = "security_amount"
-        Me.emedamageins_securityamount_colum.HeaderText = "保障額"
+        Me.emedamageins_securityamount_colum.HeaderText = "保険金額"
         Me.emedamageins_securityamount_colum.Name = "emedamageins_securityamount_colum"
-        Me.emedamageins_securityamount_colum.Width = 60
+        Me.emedamageins_securityamount_colum.Width = 66
         '
         'emedamageins_annualpremium_colum
         '
@@ -749,40 +1044,40 @@ Partial Class Form1
         Me.emedamageins_selshouldselmno_colum.DataSource = Me.IfselmstBindingSource
         Me.emedamageins_selshouldselmno_colum.DataPropertyName = "sel_should_sel_mno"
         Me.emedamageins_selshouldselmno_colum.DisplayMember = "if_sel_name"
-        Me.emedamageins_selshouldselmno_colum.HeaderText = "本万が一"
+        Me.emedamageins_selshouldselmno_colum.HeaderText = "本人万が一"
         Me.emedamageins_selshouldselmno_colum.Name = "emedamageins_selshouldselmno_colum"
         Me.emedamageins_selshouldselmno_colum.ValueMember = "if_sel_name"
-        Me.emedamageins_selshouldselmno_colum.Width = 66
+        Me.emedamageins_selshouldselmno_colum.Width = 78
         '
         'emedamageins_sposhouldselmno_colum
         '
         Me.emedamageins_sposhouldselmno_colum.DataSource = Me.IfselmstBindingSource
         Me.emedamageins_sposhouldselmno_colum.DataPropertyName = "spo_should_sel_mno"
         Me.emedamageins_sposhouldselmno_colum.DisplayMember = "if_sel_name"
-        Me.emedamageins_sposhouldselmno_colum.HeaderText = "配万が一"
+        Me.emedamageins_sposhouldselmno_colum.HeaderText = "配偶者万が一"
         Me.emedamageins_sposhouldselmno_colum.Name = "emedamageins_sposhouldselmno_colum"
         Me.emedamageins_sposhouldselmno_colum.ValueMember = "if_sel_name"
-        Me.emedamageins_sposhouldselmno_colum.Width = 66
+        Me.emedamageins_sposhouldselmno_colum.Width = 90
         '
         'emedamageins_selincapselmno_colum
         '
         Me.emedamageins_selincapselmno_colum.DataSource = Me.IfselmstBindingSource
         Me.emedamageins_selincapselmno_colum.DataPropertyName = "sel_incap_sel_mno"
         Me.emedamageins_selincapselmno_colum.DisplayMember = "if_sel_name"
-        Me.emedamageins_selincapselmno_colum.HeaderText = "本就労不能"
+        Me.emedamageins_selincapselmno_colum.HeaderText = "本人就労不能"
         Me.emedamageins_selincapselmno_colum.Name = "emedamageins_selincapselmno_colum"
         Me.emedamageins_selincapselmno_colum.ValueMember = "if_sel_name"
-        Me.emedamageins_selincapselmno_colum.Width = 78
+        Me.emedamageins_selincapselmno_colum.Width = 90
         '
         'emedamageins_spoincapselmno_colum
         '
         Me.emedamageins_spoincapselmno_colum.DataSource = Me.IfselmstBindingSource
         Me.emedamageins_spoincapselmno_colum.DataPropertyName = "spo_incap_sel_mno"
         Me.emedamageins_spoincapselmno_colum.DisplayMember = "if_sel_name"
-        Me.emedamageins_spoincapselmno_colum.HeaderText = "配就労不能"
+        Me.emedamageins_spoincapselmno_colum.HeaderText = "配偶者就労不能"
         Me.emedamageins_spoincapselmno_colum.Name = "emedamageins_spoincapselmno_colum"
         Me.emedamageins_spoincapselmno_colum.ValueMember = "if_sel_name"
-        Me.emedamageins_spoincapselmno_colum.Width = 78
+        Me.emedamageins_spoincapselmno_colum.Width = 102
         '
         'emedamageins_family_no_colum
         '
@@ -948,7 +1243,7 @@ Partial Class Form1
         '
         Me.eme_re_interd_datalist.AllowUserToResizeRows = False
         Me.eme_re_interd_datalist.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.eme_re_interd_datalist.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.eme_reinterd_mno_colum, Me.eme_reinterd_fsno_colum, Me.eme_reinterd_startage_colum, Me.eme_reinterd_dispincome_colum, Me.eme_reinterd_endage_colum, Me.eme_reinterd_memo_colum, Me.sel_should_sel_mno, Me.spo_should_sel_mno, Me.sel_incap_sel_mno, Me.spo_incap_sel_mno, Me.eme_reinterd_family_no_colum, Me.eme_reinterd_fami_pat_no_colum})
+        Me.eme_re_interd_datalist.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.eme_reinterd_mno_colum, Me.eme_reinterd_fsno_colum, Me.eme_reinterd_startage_colum, Me.eme_reinterd_dispincome_colum, Me.eme_reinterd_endage_colum, Me.eme_reinterd_memo_colum, Me.sel_should_sel_mno, Me.spo_should_sel_mno, Me.sel_incap_sel_mno, Me.spo_incap_sel_mno, Me.eme_reinterd_family_no_colum, Me.eme_reinterd_fami_pat_no_colum, Me.IdDataGridViewTextBoxColumn10, Me.ReinterdnoDataGridViewTextBoxColumn1})
         Me.eme_re_interd_datalist.DataSource = Me.EmereinterdtblBindingSource
         Me.eme_re_interd_datalist.Location = New System.Drawing.Point(6, 38)
         Me.eme_re_interd_datalist.Name = "eme_re_interd_datalist"
@@ -1009,40 +1304,40 @@ Partial Class Form1
         Me.sel_should_sel_mno.DataSource = Me.IfselmstBindingSource
         Me.sel_should_sel_mno.DataPropertyName = "sel_should_sel_mno"
         Me.sel_should_sel_mno.DisplayMember = "if_sel_name"
-        Me.sel_should_sel_mno.HeaderText = "本万が一"
+        Me.sel_should_sel_mno.HeaderText = "本人万が一"
         Me.sel_should_sel_mno.Name = "sel_should_sel_mno"
         Me.sel_should_sel_mno.ValueMember = "if_sel_name"
-        Me.sel_should_sel_mno.Width = 66
+        Me.sel_should_sel_mno.Width = 78
         '
         'spo_should_sel_mno
         '
         Me.spo_should_sel_mno.DataSource = Me.IfselmstBindingSource
         Me.spo_should_sel_mno.DataPropertyName = "spo_should_sel_mno"
         Me.spo_should_sel_mno.DisplayMember = "if_sel_name"
-        Me.spo_should_sel_mno.HeaderText = "配万が一"
+        Me.spo_should_sel_mno.HeaderText = "配偶者万が一"
         Me.spo_should_sel_mno.Name = "spo_should_sel_mno"
         Me.spo_should_sel_mno.ValueMember = "if_sel_name"
-        Me.spo_should_sel_mno.Width = 66
+        Me.spo_should_sel_mno.Width = 90
         '
         'sel_incap_sel_mno
         '
         Me.sel_incap_sel_mno.DataSource = Me.IfselmstBindingSource
         Me.sel_incap_sel_mno.DataPropertyName = "sel_incap_sel_mno"
         Me.sel_incap_sel_mno.DisplayMember = "if_sel_name"
-        Me.sel_incap_sel_mno.HeaderText = "本就労不能"
+        Me.sel_incap_sel_mno.HeaderText = "本人就労不能"
         Me.sel_incap_sel_mno.Name = "sel_incap_sel_mno"
         Me.sel_incap_sel_mno.ValueMember = "if_sel_name"
-        Me.sel_incap_sel_mno.Width = 78
+        Me.sel_incap_sel_mno.Width = 90
         '
         'spo_incap_sel_mno
         '
         Me.spo_incap_sel_mno.DataSource = Me.IfselmstBindingSource
         Me.spo_incap_sel_mno.DataPropertyName = "spo_incap_sel_mno"
         Me.spo_incap_sel_mno.DisplayMember = "if_sel_name"
-        Me.spo_incap_sel_mno.HeaderText = "配就労不能"
+        Me.spo_incap_sel_mno.HeaderText = "配偶者就労不能"
         Me.spo_incap_sel_mno.Name = "spo_incap_sel_mno"
         Me.spo_incap_sel_mno.ValueMember = "if_sel_name"
-        Me.spo_incap_sel_mno.Width = 78
+        Me.spo_incap_sel_mno.Width = 102
         '
         'eme_reinterd_family_no_colum
         '
@@ -1057,6 +1352,20 @@ Partial Class Form1
         Me.eme_reinterd_fami_pat_no_colum.HeaderText = "fami_pat_no"
         Me.eme_reinterd_fami_pat_no_colum.Name = "eme_reinterd_fami_pat_no_colum"
         Me.eme_reinterd_fami_pat_no_colum.Visible = False
+        '
+        'IdDataGridViewTextBoxColumn10
+        '
+        Me.IdDataGridViewTextBoxColumn10.DataPropertyName = "id"
+        Me.IdDataGridViewTextBoxColumn10.HeaderText = "id"
+        Me.IdDataGridViewTextBoxColumn10.Name = "IdDataGridViewTextBoxColumn10"
+        Me.IdDataGridViewTextBoxColumn10.Visible = False
+        '
+        'ReinterdnoDataGridViewTextBoxColumn1
+        '
+        Me.ReinterdnoDataGridViewTextBoxColumn1.DataPropertyName = "re_interd_no"
+        Me.ReinterdnoDataGridViewTextBoxColumn1.HeaderText = "re_interd_no"
+        Me.ReinterdnoDataGridViewTextBoxColumn1.Name = "ReinterdnoDataGridViewTextBoxColumn1"
+        Me.ReinterdnoDataGridViewTextBoxColumn1.Visible = False
         '
         'eme_re_interd_all_panel
         '
@@ -1160,7 +1469,7 @@ Partial Class Form1
         '
         Me.eme_tmp_income_datalist.AllowUserToResizeRows = False
         Me.eme_tmp_income_datalist.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.eme_tmp_income_datalist.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.eme_tmpincome_mno_colum, Me.eme_tmpincome_fsno_colum, Me.eme_tmpincome_startage_colum, Me.eme_tmpincome_dispincome_colum, Me.eme_tmpincome_memo_colum, Me.DataGridViewTextBoxColumn15, Me.DataGridViewTextBoxColumn16, Me.DataGridViewTextBoxColumn17, Me.DataGridViewTextBoxColumn18, Me.DataGridViewTextBoxColumn27, Me.eme_tmpincome_family_no_colum, Me.eme_tmpincome_fami_pat_no_colum})
+        Me.eme_tmp_income_datalist.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.eme_tmpincome_mno_colum, Me.eme_tmpincome_fsno_colum, Me.eme_tmpincome_startage_colum, Me.eme_tmpincome_dispincome_colum, Me.eme_tmpincome_memo_colum, Me.DataGridViewTextBoxColumn15, Me.DataGridViewTextBoxColumn16, Me.DataGridViewTextBoxColumn17, Me.DataGridViewTextBoxColumn18, Me.DataGridViewTextBoxColumn27, Me.eme_tmpincome_family_no_colum, Me.eme_tmpincome_fami_pat_no_colum, Me.TmpimcomenoDataGridViewTextBoxColumn1, Me.EndageDataGridViewTextBoxColumn1})
         Me.eme_tmp_income_datalist.DataSource = Me.EmetmpincometblBindingSource
         Me.eme_tmp_income_datalist.Location = New System.Drawing.Point(6, 38)
         Me.eme_tmp_income_datalist.Name = "eme_tmp_income_datalist"
@@ -1211,47 +1520,50 @@ Partial Class Form1
         '
         'DataGridViewTextBoxColumn15
         '
-        Me.DataGridViewTextBoxColumn15.DataPropertyName = "end_age"
-        Me.DataGridViewTextBoxColumn15.HeaderText = "終了年齢"
+        Me.DataGridViewTextBoxColumn15.DataSource = Me.IfselmstBindingSource
+        Me.DataGridViewTextBoxColumn15.DataPropertyName = "sel_should_sel_mno"
+        Me.DataGridViewTextBoxColumn15.DisplayMember = "if_sel_name"
+        Me.DataGridViewTextBoxColumn15.HeaderText = "本人万が一"
         Me.DataGridViewTextBoxColumn15.Name = "DataGridViewTextBoxColumn15"
-        Me.DataGridViewTextBoxColumn15.Width = 66
+        Me.DataGridViewTextBoxColumn15.ValueMember = "if_sel_name"
+        Me.DataGridViewTextBoxColumn15.Width = 78
         '
         'DataGridViewTextBoxColumn16
         '
         Me.DataGridViewTextBoxColumn16.DataSource = Me.IfselmstBindingSource
-        Me.DataGridViewTextBoxColumn16.DataPropertyName = "sel_should_sel_mno"
+        Me.DataGridViewTextBoxColumn16.DataPropertyName = "spo_should_sel_mno"
         Me.DataGridViewTextBoxColumn16.DisplayMember = "if_sel_name"
-        Me.DataGridViewTextBoxColumn16.HeaderText = "本万が一"
+        Me.DataGridViewTextBoxColumn16.HeaderText = "配偶者万が一"
         Me.DataGridViewTextBoxColumn16.Name = "DataGridViewTextBoxColumn16"
         Me.DataGridViewTextBoxColumn16.ValueMember = "if_sel_name"
-        Me.DataGridViewTextBoxColumn16.Width = 66
+        Me.DataGridViewTextBoxColumn16.Width = 90
         '
         'DataGridViewTextBoxColumn17
         '
         Me.DataGridViewTextBoxColumn17.DataSource = Me.IfselmstBindingSource
-        Me.DataGridViewTextBoxColumn17.DataPropertyName = "spo_should_sel_mno"
+        Me.DataGridViewTextBoxColumn17.DataPropertyName = "sel_incap_sel_mno"
         Me.DataGridViewTextBoxColumn17.DisplayMember = "if_sel_name"
-        Me.DataGridViewTextBoxColumn17.HeaderText = "配万が一"
+        Me.DataGridViewTextBoxColumn17.HeaderText = "本人就労不能"
         Me.DataGridViewTextBoxColumn17.Name = "DataGridViewTextBoxColumn17"
         Me.DataGridViewTextBoxColumn17.ValueMember = "if_sel_name"
-        Me.DataGridViewTextBoxColumn17.Width = 66
+        Me.DataGridViewTextBoxColumn17.Width = 90
         '
         'DataGridViewTextBoxColumn18
         '
         Me.DataGridViewTextBoxColumn18.DataSource = Me.IfselmstBindingSource
-        Me.DataGridViewTextBoxColumn18.DataPropertyName = "sel_incap_sel_mno"
+        Me.DataGridViewTextBoxColumn18.DataPropertyName = "spo_incap_sel_mno"
         Me.DataGridViewTextBoxColumn18.DisplayMember = "if_sel_name"
-        Me.DataGridViewTextBoxColumn18.HeaderText = "本就労不能"
+        Me.DataGridViewTextBoxColumn18.HeaderText = "配偶者就労不能"
         Me.DataGridViewTextBoxColumn18.Name = "DataGridViewTextBoxColumn18"
         Me.DataGridViewTextBoxColumn18.ValueMember = "if_sel_name"
-        Me.DataGridViewTextBoxColumn18.Width = 78
+        Me.DataGridViewTextBoxColumn18.Width = 102
         '
         'DataGridViewTextBoxColumn27
         '
-        Me.DataGridViewTextBoxColumn27.DataPropertyName = "spo_incap_sel_mno"
-        Me.DataGridViewTextBoxColumn27.HeaderText = "配就労不能"
+        Me.DataGridViewTextBoxColumn27.DataPropertyName = "id"
+        Me.DataGridViewTextBoxColumn27.HeaderText = "id"
         Me.DataGridViewTextBoxColumn27.Name = "DataGridViewTextBoxColumn27"
-        Me.DataGridViewTextBoxColumn27.Width = 78
+        Me.DataGridViewTextBoxColumn27.Visible = False
         '
         'eme_tmpincome_family_no_colum
         '
@@ -1266,6 +1578,20 @@ Partial Class Form1
         Me.eme_tmpincome_fami_pat_no_colum.HeaderText = "fami_pat_no"
         Me.eme_tmpincome_fami_pat_no_colum.Name = "eme_tmpincome_fami_pat_no_colum"
         Me.eme_tmpincome_fami_pat_no_colum.Visible = False
+        '
+        'TmpimcomenoDataGridViewTextBoxColumn1
+        '
+        Me.TmpimcomenoDataGridViewTextBoxColumn1.DataPropertyName = "tmp_imcome_no"
+        Me.TmpimcomenoDataGridViewTextBoxColumn1.HeaderText = "tmp_imcome_no"
+        Me.TmpimcomenoDataGridViewTextBoxColumn1.Name = "TmpimcomenoDataGridViewTextBoxColumn1"
+        Me.TmpimcomenoDataGridViewTextBoxColumn1.Visible = False
+        '
+        'EndageDataGridViewTextBoxColumn1
+        '
+        Me.EndageDataGridViewTextBoxColumn1.DataPropertyName = "end_age"
+        Me.EndageDataGridViewTextBoxColumn1.HeaderText = "終了年齢"
+        Me.EndageDataGridViewTextBoxColumn1.Name = "EndageDataGridViewTextBoxColumn1"
+        Me.EndageDataGridViewTextBoxColumn1.Visible = False
         '
         'eme_tmp_income_all_panel
         '
@@ -1376,7 +1702,7 @@ Partial Class Form1
         '
         Me.eme_ano_income_datalist.AllowUserToResizeRows = False
         Me.eme_ano_income_datalist.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.eme_ano_income_datalist.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.eme_anoincome_name_colum, Me.eme_anoincome_fsno_colum, Me.eme_anoincome_startage_colum, Me.eme_anoincome_dispincome_colum, Me.eme_anoincome_endage_colum, Me.eme_anoincome_memo_colum, Me.DataGridViewTextBoxColumn23, Me.DataGridViewTextBoxColumn24, Me.DataGridViewTextBoxColumn25, Me.DataGridViewTextBoxColumn26})
+        Me.eme_ano_income_datalist.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.eme_anoincome_name_colum, Me.eme_anoincome_fsno_colum, Me.eme_anoincome_startage_colum, Me.eme_anoincome_dispincome_colum, Me.eme_anoincome_endage_colum, Me.eme_anoincome_memo_colum, Me.DataGridViewTextBoxColumn23, Me.DataGridViewTextBoxColumn24, Me.DataGridViewTextBoxColumn25, Me.DataGridViewTextBoxColumn26, Me.eme_anoincome_family_no_colum, Me.eme_anoincome_fami_pat_no_colum, Me.IdDataGridViewTextBoxColumn23, Me.AnoimcomenoDataGridViewTextBoxColumn1})
         Me.eme_ano_income_datalist.DataSource = Me.EmeanoincometblBindingSource
         Me.eme_ano_income_datalist.Location = New System.Drawing.Point(6, 38)
         Me.eme_ano_income_datalist.Name = "eme_ano_income_datalist"
@@ -1387,7 +1713,7 @@ Partial Class Form1
         'eme_anoincome_name_colum
         '
         Me.eme_anoincome_name_colum.DataPropertyName = "ano_imcome_mno"
-        Me.eme_anoincome_name_colum.HeaderText = "名称"
+        Me.eme_anoincome_name_colum.HeaderText = "収入名"
         Me.eme_anoincome_name_colum.Name = "eme_anoincome_name_colum"
         Me.eme_anoincome_name_colum.Width = 60
         '
@@ -1434,40 +1760,68 @@ Partial Class Form1
         Me.DataGridViewTextBoxColumn23.DataSource = Me.IfselmstBindingSource
         Me.DataGridViewTextBoxColumn23.DataPropertyName = "sel_should_sel_mno"
         Me.DataGridViewTextBoxColumn23.DisplayMember = "if_sel_name"
-        Me.DataGridViewTextBoxColumn23.HeaderText = "本万が一"
+        Me.DataGridViewTextBoxColumn23.HeaderText = "本人万が一"
         Me.DataGridViewTextBoxColumn23.Name = "DataGridViewTextBoxColumn23"
         Me.DataGridViewTextBoxColumn23.ValueMember = "if_sel_name"
-        Me.DataGridViewTextBoxColumn23.Width = 66
+        Me.DataGridViewTextBoxColumn23.Width = 78
         '
         'DataGridViewTextBoxColumn24
         '
         Me.DataGridViewTextBoxColumn24.DataSource = Me.IfselmstBindingSource
         Me.DataGridViewTextBoxColumn24.DataPropertyName = "spo_should_sel_mno"
         Me.DataGridViewTextBoxColumn24.DisplayMember = "if_sel_name"
-        Me.DataGridViewTextBoxColumn24.HeaderText = "配万が一"
+        Me.DataGridViewTextBoxColumn24.HeaderText = "配偶者万が一"
         Me.DataGridViewTextBoxColumn24.Name = "DataGridViewTextBoxColumn24"
         Me.DataGridViewTextBoxColumn24.ValueMember = "if_sel_name"
-        Me.DataGridViewTextBoxColumn24.Width = 66
+        Me.DataGridViewTextBoxColumn24.Width = 90
         '
         'DataGridViewTextBoxColumn25
         '
         Me.DataGridViewTextBoxColumn25.DataSource = Me.IfselmstBindingSource
         Me.DataGridViewTextBoxColumn25.DataPropertyName = "sel_incap_sel_mno"
         Me.DataGridViewTextBoxColumn25.DisplayMember = "if_sel_name"
-        Me.DataGridViewTextBoxColumn25.HeaderText = "本就労不能"
+        Me.DataGridViewTextBoxColumn25.HeaderText = "本人就労不能"
         Me.DataGridViewTextBoxColumn25.Name = "DataGridViewTextBoxColumn25"
         Me.DataGridViewTextBoxColumn25.ValueMember = "if_sel_name"
-        Me.DataGridViewTextBoxColumn25.Width = 78
+        Me.DataGridViewTextBoxColumn25.Width = 90
         '
         'DataGridViewTextBoxColumn26
         '
         Me.DataGridViewTextBoxColumn26.DataSource = Me.IfselmstBindingSource
         Me.DataGridViewTextBoxColumn26.DataPropertyName = "spo_incap_sel_mno"
         Me.DataGridViewTextBoxColumn26.DisplayMember = "if_sel_name"
-        Me.DataGridViewTextBoxColumn26.HeaderText = "配就労不能"
+        Me.DataGridViewTextBoxColumn26.HeaderText = "配偶者就労不能"
         Me.DataGridViewTextBoxColumn26.Name = "DataGridViewTextBoxColumn26"
         Me.DataGridViewTextBoxColumn26.ValueMember = "if_sel_name"
-        Me.DataGridViewTextBoxColumn26.Width = 78
+        Me.DataGridViewTextBoxColumn26.Width = 102
+        '
+        'eme_anoincome_family_no_colum
+        '
+        Me.eme_anoincome_family_no_colum.DataPropertyName = "family_no"
+        Me.eme_anoincome_family_no_colum.HeaderText = "family_no"
+        Me.eme_anoincome_family_no_colum.Name = "eme_anoincome_family_no_colum"
+        Me.eme_anoincome_family_no_colum.Visible = False
+        '
+        'eme_anoincome_fami_pat_no_colum
+        '
+        Me.eme_anoincome_fami_pat_no_colum.DataPropertyName = "fami_pat_no"
+        Me.eme_anoincome_fami_pat_no_colum.HeaderText = "fami_pat_no"
+        Me.eme_anoincome_fami_pat_no_colum.Name = "eme_anoincome_fami_pat_no_colum"
+        Me.eme_anoincome_fami_pat_no_colum.Visible = False
+        '
+        'IdDataGridViewTextBoxColumn23
+        '
+        Me.IdDataGridViewTextBoxColumn23.DataPropertyName = "id"
+        Me.IdDataGridViewTextBoxColumn23.HeaderText = "id"
+        Me.IdDataGridViewTextBoxColumn23.Name = "IdDataGridViewTextBoxColumn23"
+        Me.IdDataGridViewTextBoxColumn23.Visible = False
+        '
+        'AnoimcomenoDataGridViewTextBoxColumn1
+        '
+        Me.AnoimcomenoDataGridViewTextBoxColumn1.DataPropertyName = "ano_imcome_no"
+        Me.AnoimcomenoDataGridViewTextBoxColumn1.HeaderText = "ano_imcome_no"
+        Me.AnoimcomenoDataGridViewTextBoxColumn1.Name = "AnoimcomenoDataGridViewTextBoxColumn1"
+        Me.AnoimcomenoDataGridViewTextBoxColumn1.Visible = False
         '
         'eme_ano_income_all_panel
         '
@@ -1578,12 +1932,119 @@ Partial Class Form1
         '
         Me.eme_soc_ins_datalist.AllowUserToResizeRows = False
         Me.eme_soc_ins_datalist.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.eme_soc_ins_datalist.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.emesocins_fsno_colum, Me.emesocins_socinsval_colum, Me.emesocins_growthrate_colum, Me.emesocins_startage_colum, Me.emesocins_endage_colum, Me.emesocins_selshouldselmno_colum, Me.emesocins_sposhouldselmno_colum, Me.emesocins_selincapselmno_colum, Me.emesocins_spoincapselmno_colum, Me.emesocins_family_no_colum, Me.emesocins_fami_pat_no_colum, Me.IdDataGridViewTextBoxColumn47, Me.SocinsnoDataGridViewTextBoxColumn1})
         Me.eme_soc_ins_datalist.DataSource = Me.EmesocinstblBindingSource
         Me.eme_soc_ins_datalist.Location = New System.Drawing.Point(6, 38)
         Me.eme_soc_ins_datalist.Name = "eme_soc_ins_datalist"
         Me.eme_soc_ins_datalist.RowTemplate.Height = 21
         Me.eme_soc_ins_datalist.Size = New System.Drawing.Size(957, 130)
         Me.eme_soc_ins_datalist.TabIndex = 1
+        '
+        'emesocins_fsno_colum
+        '
+        Me.emesocins_fsno_colum.DataSource = Me.FamstrutblBindingSource
+        Me.emesocins_fsno_colum.DataPropertyName = "soc_ins_fs_no"
+        Me.emesocins_fsno_colum.DisplayMember = "fam_name"
+        Me.emesocins_fsno_colum.HeaderText = "対象者"
+        Me.emesocins_fsno_colum.Name = "emesocins_fsno_colum"
+        Me.emesocins_fsno_colum.ValueMember = "fam_name"
+        Me.emesocins_fsno_colum.Width = 60
+        '
+        'emesocins_socinsval_colum
+        '
+        Me.emesocins_socinsval_colum.DataPropertyName = "soc_ins_val"
+        Me.emesocins_socinsval_colum.HeaderText = "社会保険料"
+        Me.emesocins_socinsval_colum.Name = "emesocins_socinsval_colum"
+        Me.emesocins_socinsval_colum.Width = 78
+        '
+        'emesocins_growthrate_colum
+        '
+        Me.emesocins_growthrate_colum.DataPropertyName = "growth_rate"
+        Me.emesocins_growthrate_colum.HeaderText = "上昇率"
+        Me.emesocins_growthrate_colum.Name = "emesocins_growthrate_colum"
+        Me.emesocins_growthrate_colum.Width = 60
+        '
+        'emesocins_startage_colum
+        '
+        Me.emesocins_startage_colum.DataPropertyName = "start_age"
+        Me.emesocins_startage_colum.HeaderText = "開始年齢"
+        Me.emesocins_startage_colum.Name = "emesocins_startage_colum"
+        Me.emesocins_startage_colum.Width = 66
+        '
+        'emesocins_endage_colum
+        '
+        Me.emesocins_endage_colum.DataPropertyName = "end_age"
+        Me.emesocins_endage_colum.HeaderText = "終了年齢"
+        Me.emesocins_endage_colum.Name = "emesocins_endage_colum"
+        Me.emesocins_endage_colum.Width = 66
+        '
+        'emesocins_selshouldselmno_colum
+        '
+        Me.emesocins_selshouldselmno_colum.DataSource = Me.IfselmstBindingSource
+        Me.emesocins_selshouldselmno_colum.DataPropertyName = "sel_should_sel_mno"
+        Me.emesocins_selshouldselmno_colum.DisplayMember = "if_sel_name"
+        Me.emesocins_selshouldselmno_colum.HeaderText = "本人万が一"
+        Me.emesocins_selshouldselmno_colum.Name = "emesocins_selshouldselmno_colum"
+        Me.emesocins_selshouldselmno_colum.ValueMember = "if_sel_name"
+        Me.emesocins_selshouldselmno_colum.Width = 78
+        '
+        'emesocins_sposhouldselmno_colum
+        '
+        Me.emesocins_sposhouldselmno_colum.DataSource = Me.IfselmstBindingSource
+        Me.emesocins_sposhouldselmno_colum.DataPropertyName = "spo_should_sel_mno"
+        Me.emesocins_sposhouldselmno_colum.DisplayMember = "if_sel_name"
+        Me.emesocins_sposhouldselmno_colum.HeaderText = "配偶者万が一"
+        Me.emesocins_sposhouldselmno_colum.Name = "emesocins_sposhouldselmno_colum"
+        Me.emesocins_sposhouldselmno_colum.ValueMember = "if_sel_name"
+        Me.emesocins_sposhouldselmno_colum.Width = 90
+        '
+        'emesocins_selincapselmno_colum
+        '
+        Me.emesocins_selincapselmno_colum.DataSource = Me.IfselmstBindingSource
+        Me.emesocins_selincapselmno_colum.DataPropertyName = "sel_incap_sel_mno"
+        Me.emesocins_selincapselmno_colum.DisplayMember = "if_sel_name"
+        Me.emesocins_selincapselmno_colum.HeaderText = "本人就労不能"
+        Me.emesocins_selincapselmno_colum.Name = "emesocins_selincapselmno_colum"
+        Me.emesocins_selincapselmno_colum.ValueMember = "if_sel_name"
+        Me.emesocins_selincapselmno_colum.Width = 90
+        '
+        'emesocins_spoincapselmno_colum
+        '
+        Me.emesocins_spoincapselmno_colum.DataSource = Me.IfselmstBindingSource
+        Me.emesocins_spoincapselmno_colum.DataPropertyName = "spo_incap_sel_mno"
+        Me.emesocins_spoincapselmno_colum.DisplayMember = "if_sel_name"
+        Me.emesocins_spoincapselmno_colum.HeaderText = "配偶者就労不能"
+        Me.emesocins_spoincapselmno_colum.Name = "emesocins_spoincapselmno_colum"
+        Me.emesocins_spoincapselmno_colum.ValueMember = "if_sel_name"
+        Me.emesocins_spoincapselmno_colum.Width = 102
+        '
+        'emesocins_family_no_colum
+        '
+        Me.emesocins_family_no_colum.DataPropertyName = "family_no"
+        Me.emesocins_family_no_colum.HeaderText = "family_no"
+        Me.emesocins_family_no_colum.Name = "emesocins_family_no_colum"
+        Me.emesocins_family_no_colum.Visible = False
+        '
+        'emesocins_fami_pat_no_colum
+        '
+        Me.emesocins_fami_pat_no_colum.DataPropertyName = "fami_pat_no"
+        Me.emesocins_fami_pat_no_colum.HeaderText = "fami_pat_no"
+        Me.emesocins_fami_pat_no_colum.Name = "emesocins_fami_pat_no_colum"
+        Me.emesocins_fami_pat_no_colum.Visible = False
+        '
+        'IdDataGridViewTextBoxColumn47
+        '
+        Me.IdDataGridViewTextBoxColumn47.DataPropertyName = "id"
+        Me.IdDataGridViewTextBoxColumn47.HeaderText = "id"
+        Me.IdDataGridViewTextBoxColumn47.Name = "IdDataGridViewTextBoxColumn47"
+        Me.IdDataGridViewTextBoxColumn47.Visible = False
+        '
+        'SocinsnoDataGridViewTextBoxColumn1
+        '
+        Me.SocinsnoDataGridViewTextBoxColumn1.DataPropertyName = "soc_ins_no"
+        Me.SocinsnoDataGridViewTextBoxColumn1.HeaderText = "soc_ins_no"
+        Me.SocinsnoDataGridViewTextBoxColumn1.Name = "SocinsnoDataGridViewTextBoxColumn1"
+        Me.SocinsnoDataGridViewTextBoxColumn1.Visible = False
         '
         'eme_soc_ins_all_panel
         '
@@ -1687,12 +2148,119 @@ Partial Class Form1
         '
         Me.eme_tax_datalist.AllowUserToResizeRows = False
         Me.eme_tax_datalist.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.eme_tax_datalist.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.emetax_fsno_colum, Me.emetax_taxval_colum, Me.emetax_growthrate_colum, Me.emetax_startage_colum, Me.emetax_endage_colum, Me.emetax_selshouldselmno_colum, Me.emetax_sposhouldselmno_colum, Me.emetax_selincapselmno_colum, Me.emetax_spoincapselmno_colum, Me.emetax_family_no_colum, Me.emetax_fami_pat_no_colum, Me.IdDataGridViewTextBoxColumn48, Me.TaxnoDataGridViewTextBoxColumn1})
         Me.eme_tax_datalist.DataSource = Me.EmetaxtblBindingSource
         Me.eme_tax_datalist.Location = New System.Drawing.Point(6, 38)
         Me.eme_tax_datalist.Name = "eme_tax_datalist"
         Me.eme_tax_datalist.RowTemplate.Height = 21
         Me.eme_tax_datalist.Size = New System.Drawing.Size(957, 130)
         Me.eme_tax_datalist.TabIndex = 1
+        '
+        'emetax_fsno_colum
+        '
+        Me.emetax_fsno_colum.DataSource = Me.FamstrutblBindingSource
+        Me.emetax_fsno_colum.DataPropertyName = "tax_fs_no"
+        Me.emetax_fsno_colum.DisplayMember = "fam_name"
+        Me.emetax_fsno_colum.HeaderText = "対象者"
+        Me.emetax_fsno_colum.Name = "emetax_fsno_colum"
+        Me.emetax_fsno_colum.ValueMember = "fam_name"
+        Me.emetax_fsno_colum.Width = 60
+        '
+        'emetax_taxval_colum
+        '
+        Me.emetax_taxval_colum.DataPropertyName = "tax_val"
+        Me.emetax_taxval_colum.HeaderText = "税金"
+        Me.emetax_taxval_colum.Name = "emetax_taxval_colum"
+        Me.emetax_taxval_colum.Width = 60
+        '
+        'emetax_growthrate_colum
+        '
+        Me.emetax_growthrate_colum.DataPropertyName = "growth_rate"
+        Me.emetax_growthrate_colum.HeaderText = "上昇率"
+        Me.emetax_growthrate_colum.Name = "emetax_growthrate_colum"
+        Me.emetax_growthrate_colum.Width = 60
+        '
+        'emetax_startage_colum
+        '
+        Me.emetax_startage_colum.DataPropertyName = "start_age"
+        Me.emetax_startage_colum.HeaderText = "開始年齢"
+        Me.emetax_startage_colum.Name = "emetax_startage_colum"
+        Me.emetax_startage_colum.Width = 66
+        '
+        'emetax_endage_colum
+        '
+        Me.emetax_endage_colum.DataPropertyName = "end_age"
+        Me.emetax_endage_colum.HeaderText = "終了年齢"
+        Me.emetax_endage_colum.Name = "emetax_endage_colum"
+        Me.emetax_endage_colum.Width = 66
+        '
+        'emetax_selshouldselmno_colum
+        '
+        Me.emetax_selshouldselmno_colum.DataSource = Me.IfselmstBindingSource
+        Me.emetax_selshouldselmno_colum.DataPropertyName = "sel_should_sel_mno"
+        Me.emetax_selshouldselmno_colum.DisplayMember = "if_sel_name"
+        Me.emetax_selshouldselmno_colum.HeaderText = "本人万が一"
+        Me.emetax_selshouldselmno_colum.Name = "emetax_selshouldselmno_colum"
+        Me.emetax_selshouldselmno_colum.ValueMember = "if_sel_name"
+        Me.emetax_selshouldselmno_colum.Width = 78
+        '
+        'emetax_sposhouldselmno_colum
+        '
+        Me.emetax_sposhouldselmno_colum.DataSource = Me.IfselmstBindingSource
+        Me.emetax_sposhouldselmno_colum.DataPropertyName = "spo_should_sel_mno"
+        Me.emetax_sposhouldselmno_colum.DisplayMember = "if_sel_name"
+        Me.emetax_sposhouldselmno_colum.HeaderText = "配偶者万が一"
+        Me.emetax_sposhouldselmno_colum.Name = "emetax_sposhouldselmno_colum"
+        Me.emetax_sposhouldselmno_colum.ValueMember = "if_sel_name"
+        Me.emetax_sposhouldselmno_colum.Width = 90
+        '
+        'emetax_selincapselmno_colum
+        '
+        Me.emetax_selincapselmno_colum.DataSource = Me.IfselmstBindingSource
+        Me.emetax_selincapselmno_colum.DataPropertyName = "sel_incap_sel_mno"
+        Me.emetax_selincapselmno_colum.DisplayMember = "if_sel_name"
+        Me.emetax_selincapselmno_colum.HeaderText = "本人就労不能"
+        Me.emetax_selincapselmno_colum.Name = "emetax_selincapselmno_colum"
+        Me.emetax_selincapselmno_colum.ValueMember = "if_sel_name"
+        Me.emetax_selincapselmno_colum.Width = 90
+        '
+        'emetax_spoincapselmno_colum
+        '
+        Me.emetax_spoincapselmno_colum.DataSource = Me.IfselmstBindingSource
+        Me.emetax_spoincapselmno_colum.DataPropertyName = "spo_incap_sel_mno"
+        Me.emetax_spoincapselmno_colum.DisplayMember = "if_sel_name"
+        Me.emetax_spoincapselmno_colum.HeaderText = "配偶者就労不能"
+        Me.emetax_spoincapselmno_colum.Name = "emetax_spoincapselmno_colum"
+        Me.emetax_spoincapselmno_colum.ValueMember = "if_sel_name"
+        Me.emetax_spoincapselmno_colum.Width = 102
+        '
+        'emetax_family_no_colum
+        '
+        Me.emetax_family_no_colum.DataPropertyName = "family_no"
+        Me.emetax_family_no_colum.HeaderText = "family_no"
+        Me.emetax_family_no_colum.Name = "emetax_family_no_colum"
+        Me.emetax_family_no_colum.Visible = False
+        '
+        'emetax_fami_pat_no_colum
+        '
+        Me.emetax_fami_pat_no_colum.DataPropertyName = "fami_pat_no"
+        Me.emetax_fami_pat_no_colum.HeaderText = "fami_pat_no"
+        Me.emetax_fami_pat_no_colum.Name = "emetax_fami_pat_no_colum"
+        Me.emetax_fami_pat_no_colum.Visible = False
+        '
+        'IdDataGridViewTextBoxColumn48
+        '
+        Me.IdDataGridViewTextBoxColumn48.DataPropertyName = "id"
+        Me.IdDataGridViewTextBoxColumn48.HeaderText = "id"
+        Me.IdDataGridViewTextBoxColumn48.Name = "IdDataGridViewTextBoxColumn48"
+        Me.IdDataGridViewTextBoxColumn48.Visible = False
+        '
+        'TaxnoDataGridViewTextBoxColumn1
+        '
+        Me.TaxnoDataGridViewTextBoxColumn1.DataPropertyName = "tax_no"
+        Me.TaxnoDataGridViewTextBoxColumn1.HeaderText = "tax_no"
+        Me.TaxnoDataGridViewTextBoxColumn1.Name = "TaxnoDataGridViewTextBoxColumn1"
+        Me.TaxnoDataGridViewTextBoxColumn1.Visible = False
         '
         'eme_tax_all_panel
         '
@@ -1897,13 +2465,44 @@ Partial Class Form1
         '
         Me.financal_asset_datalist.AllowUserToResizeRows = False
         Me.financal_asset_datalist.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.financal_asset_datalist.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.asset_rate_colum, Me.asset_maturity_colum, Me.asset_deposit_amount_colum, Me.asset_balance_colum, Me.asset_cf_assign_clum, Me.IdDataGridViewTextBoxColumn2, Me.finasset_family_no_colum, Me.finasset_fami_pat_no_colum, Me.FinassetnoDataGridViewTextBoxColumn})
+        Me.financal_asset_datalist.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.asset_mno_colum, Me.asset_product_name_colum, Me.asset_nominee_colum, Me.asset_buy_year_colum, Me.asset_rate_colum, Me.asset_maturity_colum, Me.asset_deposit_amount_colum, Me.asset_balance_colum, Me.asset_cf_assign_clum, Me.IdDataGridViewTextBoxColumn2, Me.finasset_family_no_colum, Me.finasset_fami_pat_no_colum, Me.FinassetnoDataGridViewTextBoxColumn})
         Me.financal_asset_datalist.DataSource = Me.FinassettblBindingSource
         Me.financal_asset_datalist.Location = New System.Drawing.Point(6, 38)
         Me.financal_asset_datalist.Name = "financal_asset_datalist"
         Me.financal_asset_datalist.RowTemplate.Height = 21
         Me.financal_asset_datalist.Size = New System.Drawing.Size(951, 130)
         Me.financal_asset_datalist.TabIndex = 1
+        '
+        'asset_mno_colum
+        '
+        Me.asset_mno_colum.DataSource = Me.AssetmstBindingSource
+        Me.asset_mno_colum.DataPropertyName = "asset_mno"
+        Me.asset_mno_colum.DisplayMember = "asset_name"
+        Me.asset_mno_colum.HeaderText = "種類"
+        Me.asset_mno_colum.Name = "asset_mno_colum"
+        Me.asset_mno_colum.ValueMember = "asset_name"
+        Me.asset_mno_colum.Width = 60
+        '
+        'asset_product_name_colum
+        '
+        Me.asset_product_name_colum.DataPropertyName = "product_name"
+        Me.asset_product_name_colum.HeaderText = "商品名"
+        Me.asset_product_name_colum.Name = "asset_product_name_colum"
+        Me.asset_product_name_colum.Width = 60
+        '
+        'asset_nominee_colum
+        '
+        Me.asset_nominee_colum.DataPropertyName = "nominee"
+        Me.asset_nominee_colum.HeaderText = "名義人"
+        Me.asset_nominee_colum.Name = "asset_nominee_colum"
+        Me.asset_nominee_colum.Width = 60
+        '
+        'asset_buy_year_colum
+        '
+        Me.asset_buy_year_colum.DataPropertyName = "buy_year"
+        Me.asset_buy_year_colum.HeaderText = "購入年"
+        Me.asset_buy_year_colum.Name = "asset_buy_year_colum"
+        Me.asset_buy_year_colum.Width = 60
         '
         'asset_rate_colum
         '
@@ -1938,10 +2537,10 @@ Partial Class Form1
         Me.asset_cf_assign_clum.DataSource = Me.MovenummstBindingSource
         Me.asset_cf_assign_clum.DataPropertyName = "cf_assign_no"
         Me.asset_cf_assign_clum.DisplayMember = "move_num"
-        Me.asset_cf_assign_clum.HeaderText = "CF割当"
+        Me.asset_cf_assign_clum.HeaderText = "資金移動"
         Me.asset_cf_assign_clum.Name = "asset_cf_assign_clum"
         Me.asset_cf_assign_clum.ValueMember = "move_num"
-        Me.asset_cf_assign_clum.Width = 60
+        Me.asset_cf_assign_clum.Width = 66
         '
         'IdDataGridViewTextBoxColumn2
         '
@@ -2086,7 +2685,7 @@ Partial Class Form1
         '
         Me.real_estate_datalist.AllowUserToResizeRows = False
         Me.real_estate_datalist.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.real_estate_datalist.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.real_estate_colum, Me.real_estate_house_inv_colum, Me.real_estate_nominee_colum, Me.real_estate_get_case_colum, Me.real_estate_land_address_colum, Me.real_estate_land_area_colum, Me.real_estate_get_year_colum, Me.real_estate_structure_colum, Me.real_estate_land_get_price_colum, Me.real_estate_lane_current_val_colum, Me.real_estate_land_tax_ass_colum, Me.real_estate_land_kotei_val_colum, Me.real_estate_build_get_price_colum, Me.real_estate_build_current_val_colum, Me.real_estate_build_souzoku_val_colum, Me.real_estate_build_kotei_val_colum, Me.IdDataGridViewTextBoxColumn3, Me.realestate_family_no_colum, Me.realestate_fami_pat_no_colum, Me.RealestatenoDataGridViewTextBoxColumn})
+        Me.real_estate_datalist.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.real_estate_colum, Me.real_estate_house_inv_colum, Me.real_estate_nominee_colum, Me.real_estate_get_case_colum, Me.real_estate_land_address_colum, Me.real_estate_land_area_colum, Me.real_estate_get_year_colum, Me.real_estate_structure_colum, Me.real_estate_land_get_price_colum, Me.real_estate_lane_current_val_colum, Me.real_estate_land_tax_ass_colum, Me.real_estate_land_kotei_val_colum, Me.real_estate_build_get_price_colum, Me.real_estate_build_current_val_colum, Me.real_estate_build_souzoku_val_colum, Me.real_estate_build_kotei_val_colum, Me.IdDataGridViewTextBoxColumn3, Me.realestate_family_no_colum, Me.realestate_fami_pat_no_colum, Me.RealestatenoDataGridViewTextBoxColumn, Me.EramnoDataGridViewTextBoxColumn})
         Me.real_estate_datalist.DataSource = Me.RealestatetblBindingSource
         Me.real_estate_datalist.Location = New System.Drawing.Point(6, 78)
         Me.real_estate_datalist.Name = "real_estate_datalist"
@@ -2097,24 +2696,24 @@ Partial Class Form1
         'real_estate_colum
         '
         Me.real_estate_colum.DataPropertyName = "real_estate_name"
-        Me.real_estate_colum.HeaderText = "物件名"
+        Me.real_estate_colum.HeaderText = "不動産名"
         Me.real_estate_colum.Name = "real_estate_colum"
-        Me.real_estate_colum.Width = 60
+        Me.real_estate_colum.Width = 66
         '
         'real_estate_house_inv_colum
         '
         Me.real_estate_house_inv_colum.DataSource = Me.HouseinvmstBindingSource
         Me.real_estate_house_inv_colum.DataPropertyName = "house_inv_mno"
         Me.real_estate_house_inv_colum.DisplayMember = "house_inv"
-        Me.real_estate_house_inv_colum.HeaderText = "区分"
+        Me.real_estate_house_inv_colum.HeaderText = "居住・投資"
         Me.real_estate_house_inv_colum.Name = "real_estate_house_inv_colum"
         Me.real_estate_house_inv_colum.ValueMember = "house_inv"
-        Me.real_estate_house_inv_colum.Width = 60
+        Me.real_estate_house_inv_colum.Width = 78
         '
         'real_estate_nominee_colum
         '
         Me.real_estate_nominee_colum.DataPropertyName = "nominee"
-        Me.real_estate_nominee_colum.HeaderText = "名義"
+        Me.real_estate_nominee_colum.HeaderText = "名義人"
         Me.real_estate_nominee_colum.Name = "real_estate_nominee_colum"
         Me.real_estate_nominee_colum.Width = 60
         '
@@ -2237,6 +2836,13 @@ Partial Class Form1
         Me.RealestatenoDataGridViewTextBoxColumn.Name = "RealestatenoDataGridViewTextBoxColumn"
         Me.RealestatenoDataGridViewTextBoxColumn.Width = 60
         '
+        'EramnoDataGridViewTextBoxColumn
+        '
+        Me.EramnoDataGridViewTextBoxColumn.DataPropertyName = "era_mno"
+        Me.EramnoDataGridViewTextBoxColumn.HeaderText = "元号"
+        Me.EramnoDataGridViewTextBoxColumn.Name = "EramnoDataGridViewTextBoxColumn"
+        Me.EramnoDataGridViewTextBoxColumn.Visible = False
+        '
         'real_estete_end_panel
         '
         Me.real_estete_end_panel.Location = New System.Drawing.Point(3, 460)
@@ -2288,7 +2894,7 @@ Partial Class Form1
         '
         Me.loan_datalist.AllowUserToResizeRows = False
         Me.loan_datalist.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.loan_datalist.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.IdDataGridViewTextBoxColumn11, Me.FamilynoDataGridViewTextBoxColumn12, Me.FamipatnoDataGridViewTextBoxColumn11, Me.LoannoDataGridViewTextBoxColumn})
+        Me.loan_datalist.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.loan_mno_colum, Me.loan_nominee_colum, Me.loan_originalloan_colum, Me.loan_lender_colum, Me.loan_repaymentmno_colum, Me.loan_borrowrate_colum, Me.loan_repaystart_colum, Me.loan_repayend_colum, Me.loan_annualpay_colum, Me.IdDataGridViewTextBoxColumn44, Me.loan_family_no_colum, Me.loan_fami_pat_no_colum, Me.LoannoDataGridViewTextBoxColumn})
         Me.loan_datalist.DataSource = Me.LoantblBindingSource
         Me.loan_datalist.Location = New System.Drawing.Point(6, 41)
         Me.loan_datalist.Name = "loan_datalist"
@@ -2296,26 +2902,92 @@ Partial Class Form1
         Me.loan_datalist.Size = New System.Drawing.Size(951, 130)
         Me.loan_datalist.TabIndex = 2
         '
-        'IdDataGridViewTextBoxColumn11
+        'loan_mno_colum
         '
-        Me.IdDataGridViewTextBoxColumn11.DataPropertyName = "id"
-        Me.IdDataGridViewTextBoxColumn11.HeaderText = "id"
-        Me.IdDataGridViewTextBoxColumn11.Name = "IdDataGridViewTextBoxColumn11"
-        Me.IdDataGridViewTextBoxColumn11.Visible = False
+        Me.loan_mno_colum.DataPropertyName = "loan_mno"
+        Me.loan_mno_colum.HeaderText = "ローン種類"
+        Me.loan_mno_colum.Name = "loan_mno_colum"
+        Me.loan_mno_colum.Width = 78
         '
-        'FamilynoDataGridViewTextBoxColumn12
+        'loan_nominee_colum
         '
-        Me.FamilynoDataGridViewTextBoxColumn12.DataPropertyName = "family_no"
-        Me.FamilynoDataGridViewTextBoxColumn12.HeaderText = "family_no"
-        Me.FamilynoDataGridViewTextBoxColumn12.Name = "FamilynoDataGridViewTextBoxColumn12"
-        Me.FamilynoDataGridViewTextBoxColumn12.Visible = False
+        Me.loan_nominee_colum.DataPropertyName = "nominee"
+        Me.loan_nominee_colum.HeaderText = "名義人"
+        Me.loan_nominee_colum.Name = "loan_nominee_colum"
+        Me.loan_nominee_colum.Width = 60
         '
-        'FamipatnoDataGridViewTextBoxColumn11
+        'loan_originalloan_colum
         '
-        Me.FamipatnoDataGridViewTextBoxColumn11.DataPropertyName = "fami_pat_no"
-        Me.FamipatnoDataGridViewTextBoxColumn11.HeaderText = "fami_pat_no"
-        Me.FamipatnoDataGridViewTextBoxColumn11.Name = "FamipatnoDataGridViewTextBoxColumn11"
-        Me.FamipatnoDataGridViewTextBoxColumn11.Visible = False
+        Me.loan_originalloan_colum.DataPropertyName = "original_loan"
+        Me.loan_originalloan_colum.HeaderText = "当初借入額"
+        Me.loan_originalloan_colum.Name = "loan_originalloan_colum"
+        Me.loan_originalloan_colum.Width = 78
+        '
+        'loan_lender_colum
+        '
+        Me.loan_lender_colum.DataPropertyName = "lender"
+        Me.loan_lender_colum.HeaderText = "借入先"
+        Me.loan_lender_colum.Name = "loan_lender_colum"
+        Me.loan_lender_colum.Width = 60
+        '
+        'loan_repaymentmno_colum
+        '
+        Me.loan_repaymentmno_colum.DataSource = Me.RepaymentmstBindingSource
+        Me.loan_repaymentmno_colum.DataPropertyName = "repayment_mno"
+        Me.loan_repaymentmno_colum.DisplayMember = "repayment"
+        Me.loan_repaymentmno_colum.HeaderText = "返済方法"
+        Me.loan_repaymentmno_colum.Name = "loan_repaymentmno_colum"
+        Me.loan_repaymentmno_colum.ValueMember = "repayment"
+        Me.loan_repaymentmno_colum.Width = 66
+        '
+        'loan_borrowrate_colum
+        '
+        Me.loan_borrowrate_colum.DataPropertyName = "borrow_rate"
+        Me.loan_borrowrate_colum.HeaderText = "借入金利"
+        Me.loan_borrowrate_colum.Name = "loan_borrowrate_colum"
+        Me.loan_borrowrate_colum.Width = 66
+        '
+        'loan_repaystart_colum
+        '
+        Me.loan_repaystart_colum.DataPropertyName = "repay_start"
+        Me.loan_repaystart_colum.HeaderText = "返済開始"
+        Me.loan_repaystart_colum.Name = "loan_repaystart_colum"
+        Me.loan_repaystart_colum.Width = 66
+        '
+        'loan_repayend_colum
+        '
+        Me.loan_repayend_colum.DataPropertyName = "repay_end"
+        Me.loan_repayend_colum.HeaderText = "返済終了"
+        Me.loan_repayend_colum.Name = "loan_repayend_colum"
+        Me.loan_repayend_colum.Width = 66
+        '
+        'loan_annualpay_colum
+        '
+        Me.loan_annualpay_colum.DataPropertyName = "annual_pay"
+        Me.loan_annualpay_colum.HeaderText = "年間返済額"
+        Me.loan_annualpay_colum.Name = "loan_annualpay_colum"
+        Me.loan_annualpay_colum.Width = 78
+        '
+        'IdDataGridViewTextBoxColumn44
+        '
+        Me.IdDataGridViewTextBoxColumn44.DataPropertyName = "id"
+        Me.IdDataGridViewTextBoxColumn44.HeaderText = "id"
+        Me.IdDataGridViewTextBoxColumn44.Name = "IdDataGridViewTextBoxColumn44"
+        Me.IdDataGridViewTextBoxColumn44.Visible = False
+        '
+        'loan_family_no_colum
+        '
+        Me.loan_family_no_colum.DataPropertyName = "family_no"
+        Me.loan_family_no_colum.HeaderText = "family_no"
+        Me.loan_family_no_colum.Name = "loan_family_no_colum"
+        Me.loan_family_no_colum.Visible = False
+        '
+        'loan_fami_pat_no_colum
+        '
+        Me.loan_fami_pat_no_colum.DataPropertyName = "fami_pat_no"
+        Me.loan_fami_pat_no_colum.HeaderText = "fami_pat_no"
+        Me.loan_fami_pat_no_colum.Name = "loan_fami_pat_no_colum"
+        Me.loan_fami_pat_no_colum.Visible = False
         '
         'LoannoDataGridViewTextBoxColumn
         '
@@ -2366,7 +3038,7 @@ Partial Class Form1
         '
         Me.life_ins_datalist.AllowUserToResizeRows = False
         Me.life_ins_datalist.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.life_ins_datalist.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.life_ins_company_colum, Me.life_ins_type_colum, Me.life_ins_cont_colum, Me.life_ins_insure_colum, Me.life_ins_recipi_colum, Me.life_ins_tax_colum, Me.life_ins_cont_year_colum, Me.life_ins_cont_age_colum, Me.life_ins_pay_period_colum, Me.life_ins_security_amount_colum, Me.life_ins_annual_premium_colum, Me.IdDataGridViewTextBoxColumn1, Me.lifeins_family_no_colum, Me.lifeins_fami_pat_no_colum, Me.LifeinsnoDataGridViewTextBoxColumn})
+        Me.life_ins_datalist.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.life_ins_company_colum, Me.life_ins_type_colum, Me.life_ins_cont_colum, Me.life_ins_insure_colum, Me.life_ins_recipi_colum, Me.life_ins_tax_colum, Me.life_ins_cont_year_colum, Me.life_ins_cont_age_colum, Me.life_ins_pay_period_colum, Me.life_ins_security_amount_colum, Me.life_ins_annual_premium_colum, Me.IdDataGridViewTextBoxColumn1, Me.lifeins_family_no_colum1, Me.lifeins_fami_pat_no_colum1, Me.LifeinsnoDataGridViewTextBoxColumn})
         Me.life_ins_datalist.DataSource = Me.LifeinstblBindingSource
         Me.life_ins_datalist.Location = New System.Drawing.Point(6, 38)
         Me.life_ins_datalist.Name = "life_ins_datalist"
@@ -2377,9 +3049,9 @@ Partial Class Form1
         'life_ins_company_colum
         '
         Me.life_ins_company_colum.DataPropertyName = "li_company_mno"
-        Me.life_ins_company_colum.HeaderText = "保険会社"
+        Me.life_ins_company_colum.HeaderText = "保険会社名"
         Me.life_ins_company_colum.Name = "life_ins_company_colum"
-        Me.life_ins_company_colum.Width = 66
+        Me.life_ins_company_colum.Width = 78
         '
         'life_ins_type_colum
         '
@@ -2455,9 +3127,9 @@ Partial Class Form1
         'life_ins_security_amount_colum
         '
         Me.life_ins_security_amount_colum.DataPropertyName = "security_amount"
-        Me.life_ins_security_amount_colum.HeaderText = "保障額"
+        Me.life_ins_security_amount_colum.HeaderText = "保険金額"
         Me.life_ins_security_amount_colum.Name = "life_ins_security_amount_colum"
-        Me.life_ins_security_amount_colum.Width = 60
+        Me.life_ins_security_amount_colum.Width = 66
         '
         'life_ins_annual_premium_colum
         '
@@ -2473,19 +3145,19 @@ Partial Class Form1
         Me.IdDataGridViewTextBoxColumn1.Name = "IdDataGridViewTextBoxColumn1"
         Me.IdDataGridViewTextBoxColumn1.Visible = False
         '
-        'lifeins_family_no_colum
+        'lifeins_family_no_colum1
         '
-        Me.lifeins_family_no_colum.DataPropertyName = "family_no"
-        Me.lifeins_family_no_colum.HeaderText = "family_no"
-        Me.lifeins_family_no_colum.Name = "lifeins_family_no_colum"
-        Me.lifeins_family_no_colum.Visible = False
+        Me.lifeins_family_no_colum1.DataPropertyName = "family_no"
+        Me.lifeins_family_no_colum1.HeaderText = "family_no"
+        Me.lifeins_family_no_colum1.Name = "lifeins_family_no_colum1"
+        Me.lifeins_family_no_colum1.Visible = False
         '
-        'lifeins_fami_pat_no_colum
+        'lifeins_fami_pat_no_colum1
         '
-        Me.lifeins_fami_pat_no_colum.DataPropertyName = "fami_pat_no"
-        Me.lifeins_fami_pat_no_colum.HeaderText = "fami_pat_no"
-        Me.lifeins_fami_pat_no_colum.Name = "lifeins_fami_pat_no_colum"
-        Me.lifeins_fami_pat_no_colum.Visible = False
+        Me.lifeins_fami_pat_no_colum1.DataPropertyName = "fami_pat_no"
+        Me.lifeins_fami_pat_no_colum1.HeaderText = "fami_pat_no"
+        Me.lifeins_fami_pat_no_colum1.Name = "lifeins_fami_pat_no_colum1"
+        Me.lifeins_fami_pat_no_colum1.Visible = False
         '
         'LifeinsnoDataGridViewTextBoxColumn
         '
@@ -2603,7 +3275,7 @@ Partial Class Form1
         '
         Me.damage_ins_datalist.AllowUserToResizeRows = False
         Me.damage_ins_datalist.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.damage_ins_datalist.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.damage_ins_company_colum, Me.damage_ins_type_colum, Me.damage_ins_cont_colum, Me.damage_ins_insure_colum, Me.damage_ins_recipi_colum, Me.damage_ins_cont_year_colum, Me.damage_ins_cont_age_colum, Me.damage_ins_pay_period_colum, Me.damage_ins_tax_colum, Me.damage_ins_security_amount_colum, Me.damage_ins_annual_premium_colum, Me.IdDataGridViewTextBoxColumn, Me.damageins_family_no_colum, Me.damageins_fami_pat_no_colum, Me.DamageinsnoDataGridViewTextBoxColumn})
+        Me.damage_ins_datalist.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.damage_ins_company_colum, Me.damage_ins_type_colum, Me.damage_ins_cont_colum, Me.damage_ins_insure_colum, Me.damage_ins_recipi_colum, Me.damage_ins_cont_year_colum, Me.damage_ins_cont_age_colum, Me.damage_ins_pay_period_colum, Me.damage_ins_tax_colum, Me.damage_ins_security_amount_colum, Me.damage_ins_annual_premium_colum, Me.IdDataGridViewTextBoxColumn, Me.damageins_family_no_colum1, Me.damageins_fami_pat_no_colum1, Me.DamageinsnoDataGridViewTextBoxColumn})
         Me.damage_ins_datalist.DataSource = Me.DamageinstblBindingSource
         Me.damage_ins_datalist.Location = New System.Drawing.Point(6, 38)
         Me.damage_ins_datalist.Name = "damage_ins_datalist"
@@ -2614,9 +3286,9 @@ Partial Class Form1
         'damage_ins_company_colum
         '
         Me.damage_ins_company_colum.DataPropertyName = "da_company_mno"
-        Me.damage_ins_company_colum.HeaderText = "保険会社"
+        Me.damage_ins_company_colum.HeaderText = "保険会社名"
         Me.damage_ins_company_colum.Name = "damage_ins_company_colum"
-        Me.damage_ins_company_colum.Width = 66
+        Me.damage_ins_company_colum.Width = 78
         '
         'damage_ins_type_colum
         '
@@ -2689,9 +3361,9 @@ Partial Class Form1
         'damage_ins_security_amount_colum
         '
         Me.damage_ins_security_amount_colum.DataPropertyName = "security_amount"
-        Me.damage_ins_security_amount_colum.HeaderText = "保障額"
+        Me.damage_ins_security_amount_colum.HeaderText = "保険金額"
         Me.damage_ins_security_amount_colum.Name = "damage_ins_security_amount_colum"
-        Me.damage_ins_security_amount_colum.Width = 60
+        Me.damage_ins_security_amount_colum.Width = 66
         '
         'damage_ins_annual_premium_colum
         '
@@ -2707,19 +3379,19 @@ Partial Class Form1
         Me.IdDataGridViewTextBoxColumn.Name = "IdDataGridViewTextBoxColumn"
         Me.IdDataGridViewTextBoxColumn.Visible = False
         '
-        'damageins_family_no_colum
+        'damageins_family_no_colum1
         '
-        Me.damageins_family_no_colum.DataPropertyName = "family_no"
-        Me.damageins_family_no_colum.HeaderText = "family_no"
-        Me.damageins_family_no_colum.Name = "damageins_family_no_colum"
-        Me.damageins_family_no_colum.Visible = False
+        Me.damageins_family_no_colum1.DataPropertyName = "family_no"
+        Me.damageins_family_no_colum1.HeaderText = "family_no"
+        Me.damageins_family_no_colum1.Name = "damageins_family_no_colum1"
+        Me.damageins_family_no_colum1.Visible = False
         '
-        'damageins_fami_pat_no_colum
+        'damageins_fami_pat_no_colum1
         '
-        Me.damageins_fami_pat_no_colum.DataPropertyName = "fami_pat_no"
-        Me.damageins_fami_pat_no_colum.HeaderText = "fami_pat_no"
-        Me.damageins_fami_pat_no_colum.Name = "damageins_fami_pat_no_colum"
-        Me.damageins_fami_pat_no_colum.Visible = False
+        Me.damageins_fami_pat_no_colum1.DataPropertyName = "fami_pat_no"
+        Me.damageins_fami_pat_no_colum1.HeaderText = "fami_pat_no"
+        Me.damageins_fami_pat_no_colum1.Name = "damageins_fami_pat_no_colum1"
+        Me.damageins_fami_pat_no_colum1.Visible = False
         '
         'DamageinsnoDataGridViewTextBoxColumn
         '
@@ -3735,32 +4407,32 @@ Partial Class Form1
         '
         Me.House_inv_mstTableAdapter.ClearBeforeFill = True
         '
+        'IdDataGridViewTextBoxColumn11
+        '
+        Me.IdDataGridViewTextBoxColumn11.DataPropertyName = "id"
+        Me.IdDataGridViewTextBoxColumn11.HeaderText = "id"
+        Me.IdDataGridViewTextBoxColumn11.Name = "IdDataGridViewTextBoxColumn11"
+        Me.IdDataGridViewTextBoxColumn11.Visible = False
+        '
+        'FamilynoDataGridViewTextBoxColumn12
+        '
+        Me.FamilynoDataGridViewTextBoxColumn12.DataPropertyName = "family_no"
+        Me.FamilynoDataGridViewTextBoxColumn12.HeaderText = "family_no"
+        Me.FamilynoDataGridViewTextBoxColumn12.Name = "FamilynoDataGridViewTextBoxColumn12"
+        Me.FamilynoDataGridViewTextBoxColumn12.Visible = False
+        '
+        'FamipatnoDataGridViewTextBoxColumn11
+        '
+        Me.FamipatnoDataGridViewTextBoxColumn11.DataPropertyName = "fami_pat_no"
+        Me.FamipatnoDataGridViewTextBoxColumn11.HeaderText = "fami_pat_no"
+        Me.FamipatnoDataGridViewTextBoxColumn11.Name = "FamipatnoDataGridViewTextBoxColumn11"
+        Me.FamipatnoDataGridViewTextBoxColumn11.Visible = False
+        '
         'PaymentnoDataGridViewTextBoxColumn
         '
         Me.PaymentnoDataGridViewTextBoxColumn.HeaderText = "PaymentnoDataGridViewTextBoxColumn"
         Me.PaymentnoDataGridViewTextBoxColumn.Name = "PaymentnoDataGridViewTextBoxColumn"
         Me.PaymentnoDataGridViewTextBoxColumn.Width = 110
-        '
-        'IdDataGridViewTextBoxColumn44
-        '
-        Me.IdDataGridViewTextBoxColumn44.DataPropertyName = "id"
-        Me.IdDataGridViewTextBoxColumn44.HeaderText = "id"
-        Me.IdDataGridViewTextBoxColumn44.Name = "IdDataGridViewTextBoxColumn44"
-        Me.IdDataGridViewTextBoxColumn44.Visible = False
-        '
-        'loan_family_no_colum
-        '
-        Me.loan_family_no_colum.DataPropertyName = "family_no"
-        Me.loan_family_no_colum.HeaderText = "family_no"
-        Me.loan_family_no_colum.Name = "loan_family_no_colum"
-        Me.loan_family_no_colum.Visible = False
-        '
-        'loan_fami_pat_no_colum
-        '
-        Me.loan_fami_pat_no_colum.DataPropertyName = "fami_pat_no"
-        Me.loan_fami_pat_no_colum.HeaderText = "fami_pat_no"
-        Me.loan_fami_pat_no_colum.Name = "loan_fami_pat_no_colum"
-        Me.loan_fami_pat_no_colum.Visible = False
         '
         'HousetblBindingSource
         '
@@ -4329,6 +5001,34 @@ Partial Class Form1
         Me.DataGridViewTextBoxColumn2.HeaderText = "DataGridViewTextBoxColumn2"
         Me.DataGridViewTextBoxColumn2.Name = "DataGridViewTextBoxColumn2"
         Me.DataGridViewTextBoxColumn2.Width = 110
+        '
+        'damageins_family_no_colum
+        '
+        Me.damageins_family_no_colum.DataPropertyName = "family_no"
+        Me.damageins_family_no_colum.HeaderText = "family_no"
+        Me.damageins_family_no_colum.Name = "damageins_family_no_colum"
+        Me.damageins_family_no_colum.Visible = False
+        '
+        'damageins_fami_pat_no_colum
+        '
+        Me.damageins_fami_pat_no_colum.DataPropertyName = "fami_pat_no"
+        Me.damageins_fami_pat_no_colum.HeaderText = "fami_pat_no"
+        Me.damageins_fami_pat_no_colum.Name = "damageins_fami_pat_no_colum"
+        Me.damageins_fami_pat_no_colum.Visible = False
+        '
+        'lifeins_family_no_colum
+        '
+        Me.lifeins_family_no_colum.DataPropertyName = "family_no"
+        Me.lifeins_family_no_colum.HeaderText = "family_no"
+        Me.lifeins_family_no_colum.Name = "lifeins_family_no_colum"
+        Me.lifeins_family_no_colum.Visible = False
+        '
+        'lifeins_fami_pat_no_colum
+        '
+        Me.lifeins_fami_pat_no_colum.DataPropertyName = "fami_pat_no"
+        Me.lifeins_fami_pat_no_colum.HeaderText = "fami_pat_no"
+        Me.lifeins_fami_pat_no_colum.Name = "lifeins_fami_pat_no_colum"
+        Me.lifeins_fami_pat_no_colum.Visible = False
         '
         'Increase_budget_ain_tblTableAdapter
         '
@@ -8042,70 +8742,6 @@ Partial Class Form1
         '
         Me.Ano_income_mstTableAdapter.ClearBeforeFill = True
         '
-        'Column73
-        '
-        Me.Column73.HeaderText = "Column73"
-        Me.Column73.Name = "Column73"
-        Me.Column73.Width = 66
-        '
-        'Column74
-        '
-        Me.Column74.HeaderText = "Column74"
-        Me.Column74.Name = "Column74"
-        Me.Column74.Width = 66
-        '
-        'DataGridViewTextBoxColumn21
-        '
-        Me.DataGridViewTextBoxColumn21.HeaderText = "DataGridViewTextBoxColumn21"
-        Me.DataGridViewTextBoxColumn21.Name = "DataGridViewTextBoxColumn21"
-        Me.DataGridViewTextBoxColumn21.Width = 110
-        '
-        'FamilynoDataGridViewTextBoxColumn2
-        '
-        Me.FamilynoDataGridViewTextBoxColumn2.DataPropertyName = "family_no"
-        Me.FamilynoDataGridViewTextBoxColumn2.HeaderText = "family_no"
-        Me.FamilynoDataGridViewTextBoxColumn2.Name = "FamilynoDataGridViewTextBoxColumn2"
-        Me.FamilynoDataGridViewTextBoxColumn2.Visible = False
-        '
-        'FamipatnoDataGridViewTextBoxColumn2
-        '
-        Me.FamipatnoDataGridViewTextBoxColumn2.DataPropertyName = "fami_pat_no"
-        Me.FamipatnoDataGridViewTextBoxColumn2.HeaderText = "fami_pat_no"
-        Me.FamipatnoDataGridViewTextBoxColumn2.Name = "FamipatnoDataGridViewTextBoxColumn2"
-        Me.FamipatnoDataGridViewTextBoxColumn2.Visible = False
-        '
-        'Column71
-        '
-        Me.Column71.HeaderText = "Column71"
-        Me.Column71.Name = "Column71"
-        Me.Column71.Width = 66
-        '
-        'Column72
-        '
-        Me.Column72.HeaderText = "Column72"
-        Me.Column72.Name = "Column72"
-        Me.Column72.Width = 66
-        '
-        'DataGridViewTextBoxColumn20
-        '
-        Me.DataGridViewTextBoxColumn20.HeaderText = "DataGridViewTextBoxColumn20"
-        Me.DataGridViewTextBoxColumn20.Name = "DataGridViewTextBoxColumn20"
-        Me.DataGridViewTextBoxColumn20.Width = 110
-        '
-        'FamilynoDataGridViewTextBoxColumn1
-        '
-        Me.FamilynoDataGridViewTextBoxColumn1.DataPropertyName = "family_no"
-        Me.FamilynoDataGridViewTextBoxColumn1.HeaderText = "family_no"
-        Me.FamilynoDataGridViewTextBoxColumn1.Name = "FamilynoDataGridViewTextBoxColumn1"
-        Me.FamilynoDataGridViewTextBoxColumn1.Visible = False
-        '
-        'FamipatnoDataGridViewTextBoxColumn1
-        '
-        Me.FamipatnoDataGridViewTextBoxColumn1.DataPropertyName = "fami_pat_no"
-        Me.FamipatnoDataGridViewTextBoxColumn1.HeaderText = "fami_pat_no"
-        Me.FamipatnoDataGridViewTextBoxColumn1.Name = "FamipatnoDataGridViewTextBoxColumn1"
-        Me.FamipatnoDataGridViewTextBoxColumn1.Visible = False
-        '
         'Change1mstBindingSource
         '
         Me.Change1mstBindingSource.DataMember = "change1_mst"
@@ -8114,6 +8750,13 @@ Partial Class Form1
         'Change1_mstTableAdapter
         '
         Me.Change1_mstTableAdapter.ClearBeforeFill = True
+        '
+        'anoincome_fami_pat_no_colum
+        '
+        Me.anoincome_fami_pat_no_colum.DataPropertyName = "fami_pat_no"
+        Me.anoincome_fami_pat_no_colum.HeaderText = "fami_pat_no"
+        Me.anoincome_fami_pat_no_colum.Name = "anoincome_fami_pat_no_colum"
+        Me.anoincome_fami_pat_no_colum.Visible = False
         '
         'Child_edu_tbl_upvalBindingSource
         '
@@ -8147,31 +8790,11 @@ Partial Class Form1
         Me.FampattblBindingSource.DataMember = "fam_pat_tbl"
         Me.FampattblBindingSource.DataSource = Me.MoneyDataSet
         '
-        'anoincome_fam_pat_no_colum
-        '
-        Me.anoincome_fam_pat_no_colum.HeaderText = "anoincome_fam_pat_no_colum"
-        Me.anoincome_fam_pat_no_colum.Name = "anoincome_fam_pat_no_colum"
-        Me.anoincome_fam_pat_no_colum.Width = 110
-        '
         'DataGridViewTextBoxColumn3
         '
         Me.DataGridViewTextBoxColumn3.HeaderText = "DataGridViewTextBoxColumn3"
         Me.DataGridViewTextBoxColumn3.Name = "DataGridViewTextBoxColumn3"
         Me.DataGridViewTextBoxColumn3.Width = 110
-        '
-        'damageins_family_no_colum1
-        '
-        Me.damageins_family_no_colum1.DataPropertyName = "family_no"
-        Me.damageins_family_no_colum1.HeaderText = "family_no"
-        Me.damageins_family_no_colum1.Name = "damageins_family_no_colum1"
-        Me.damageins_family_no_colum1.Visible = False
-        '
-        'damageins_fami_pat_no_colum1
-        '
-        Me.damageins_fami_pat_no_colum1.DataPropertyName = "fami_pat_no"
-        Me.damageins_fami_pat_no_colum1.HeaderText = "fami_pat_no"
-        Me.damageins_fami_pat_no_colum1.Name = "damageins_fami_pat_no_colum1"
-        Me.damageins_fami_pat_no_colum1.Visible = False
         '
         'DataGridViewTextBoxColumn4
         '
@@ -8193,20 +8816,6 @@ Partial Class Form1
         Me.DataGridViewTextBoxColumn5.HeaderText = "DataGridViewTextBoxColumn5"
         Me.DataGridViewTextBoxColumn5.Name = "DataGridViewTextBoxColumn5"
         Me.DataGridViewTextBoxColumn5.Width = 110
-        '
-        'lifeins_family_no_colum1
-        '
-        Me.lifeins_family_no_colum1.DataPropertyName = "family_no"
-        Me.lifeins_family_no_colum1.HeaderText = "family_no"
-        Me.lifeins_family_no_colum1.Name = "lifeins_family_no_colum1"
-        Me.lifeins_family_no_colum1.Visible = False
-        '
-        'lifeins_fami_pat_no_colum1
-        '
-        Me.lifeins_fami_pat_no_colum1.DataPropertyName = "fami_pat_no"
-        Me.lifeins_fami_pat_no_colum1.HeaderText = "fami_pat_no"
-        Me.lifeins_fami_pat_no_colum1.Name = "lifeins_fami_pat_no_colum1"
-        Me.lifeins_fami_pat_no_colum1.Visible = False
         '
         'DataGridViewTextBoxColumn6
         '
@@ -8514,6 +9123,8 @@ Partial Class Form1
         Me.TableAdapterManager.fam_pat_tblTableAdapter = Me.Fam_pat_tblTableAdapter
         Me.TableAdapterManager.fam_stru_tblTableAdapter = Me.Fam_stru_tblTableAdapter
         Me.TableAdapterManager.fin_asset_tblTableAdapter = Me.Fin_asset_tblTableAdapter
+        Me.TableAdapterManager.future_inc_tblTableAdapter = Me.Future_inc_tblTableAdapter
+        Me.TableAdapterManager.future_pay_tblTableAdapter = Me.Future_pay_tblTableAdapter
         Me.TableAdapterManager.house_tblTableAdapter = Me.House_tblTableAdapter
         Me.TableAdapterManager.leisure_tblTableAdapter = Me.Leisure_tblTableAdapter
         Me.TableAdapterManager.life_ins_tblTableAdapter = Me.Life_ins_tblTableAdapter

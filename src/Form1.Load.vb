@@ -14,6 +14,7 @@ Partial Public Class Form1
         Adjust(Me)
 
         'コンボボックスのマスタ
+        Me.Asset_mstTableAdapter.Fill(Me.MoneyDataSet.asset_mst)
         Me.Build_type_mst1TableAdapter.Fill(Me.MoneyDataSet.build_type_mst1)
         Me.Build_type_mst2TableAdapter.Fill(Me.MoneyDataSet.build_type_mst2)
         Me.Change1_mstTableAdapter.Fill(Me.MoneyDataSet.change1_mst)
