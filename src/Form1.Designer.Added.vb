@@ -17,6 +17,11 @@ Partial Class Form1
     Friend WithEvents pic_fam3 As System.Windows.Forms.PictureBox
     Friend WithEvents name_fam4 As System.Windows.Forms.Label
     Friend WithEvents pic_fam4 As System.Windows.Forms.PictureBox
+    Friend WithEvents base_date_label As System.Windows.Forms.Label
+    Friend WithEvents last_up_date_label As System.Windows.Forms.Label
+    Friend WithEvents closing_month_label As System.Windows.Forms.Label
+    Friend WithEvents lifeplan_income_label As System.Windows.Forms.Label
+    Friend WithEvents lifeplan_pay_label As System.Windows.Forms.Label
     Friend WithEvents fund_transfer_tab As System.Windows.Forms.TabPage
     Friend WithEvents financal_asset_group As System.Windows.Forms.GroupBox
     Friend WithEvents real_estate_group As System.Windows.Forms.GroupBox

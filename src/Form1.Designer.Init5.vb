@@ -3554,7 +3554,7 @@ Partial Class Form1
         'last_up_date_text
         '
         Me.last_up_date_text.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Fampattblf1BindingSource, "update_date", True))
-        Me.last_up_date_text.Location = New System.Drawing.Point(94, 52)
+        Me.last_up_date_text.Location = New System.Drawing.Point(94, 66)
         Me.last_up_date_text.Name = "last_up_date_text"
         Me.last_up_date_text.ReadOnly = True
         Me.last_up_date_text.Size = New System.Drawing.Size(80, 19)
@@ -3563,7 +3563,7 @@ Partial Class Form1
         'base_date_text
         '
         Me.base_date_text.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Fampattblf1BindingSource, "base_date", True))
-        Me.base_date_text.Location = New System.Drawing.Point(8, 52)
+        Me.base_date_text.Location = New System.Drawing.Point(8, 66)
         Me.base_date_text.Name = "base_date_text"
         Me.base_date_text.ReadOnly = True
         Me.base_date_text.Size = New System.Drawing.Size(80, 19)
@@ -3572,7 +3572,7 @@ Partial Class Form1
         'closing_month
         '
         Me.closing_month.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Fampattblf1BindingSource, "closing_month", True))
-        Me.closing_month.Location = New System.Drawing.Point(180, 52)
+        Me.closing_month.Location = New System.Drawing.Point(180, 66)
         Me.closing_month.Name = "closing_month"
         Me.closing_month.Size = New System.Drawing.Size(40, 19)
         Me.closing_month.TabIndex = 3
@@ -3580,7 +3580,7 @@ Partial Class Form1
         'lifeplan_income_text
         '
         Me.lifeplan_income_text.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Fampattblf1BindingSource, "all_income", True))
-        Me.lifeplan_income_text.Location = New System.Drawing.Point(226, 52)
+        Me.lifeplan_income_text.Location = New System.Drawing.Point(226, 66)
         Me.lifeplan_income_text.Name = "lifeplan_income_text"
         Me.lifeplan_income_text.ReadOnly = True
         Me.lifeplan_income_text.Size = New System.Drawing.Size(90, 19)
@@ -3589,7 +3589,7 @@ Partial Class Form1
         'lifeplan_pay_text
         '
         Me.lifeplan_pay_text.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Fampattblf1BindingSource, "all_pay", True))
-        Me.lifeplan_pay_text.Location = New System.Drawing.Point(322, 52)
+        Me.lifeplan_pay_text.Location = New System.Drawing.Point(322, 66)
         Me.lifeplan_pay_text.Name = "lifeplan_pay_text"
         Me.lifeplan_pay_text.ReadOnly = True
         Me.lifeplan_pay_text.Size = New System.Drawing.Size(90, 19)
@@ -3683,7 +3683,7 @@ Partial Class Form1
         '
         'sel_fami_pat_no
         '
-        Me.sel_fami_pat_no.Location = New System.Drawing.Point(464, 52)
+        Me.sel_fami_pat_no.Location = New System.Drawing.Point(464, 66)
         Me.sel_fami_pat_no.Name = "sel_fami_pat_no"
         Me.sel_fami_pat_no.Size = New System.Drawing.Size(40, 19)
         Me.sel_fami_pat_no.TabIndex = 15
@@ -3691,7 +3691,7 @@ Partial Class Form1
         '
         'plan_sel_family_no
         '
-        Me.plan_sel_family_no.Location = New System.Drawing.Point(418, 52)
+        Me.plan_sel_family_no.Location = New System.Drawing.Point(418, 66)
         Me.plan_sel_family_no.Name = "plan_sel_family_no"
         Me.plan_sel_family_no.Size = New System.Drawing.Size(40, 19)
         Me.plan_sel_family_no.TabIndex = 16
@@ -3814,6 +3814,51 @@ Partial Class Form1
         Me.pic_fam4.Size = New System.Drawing.Size(16, 16)
         Me.pic_fam4.TabIndex = 30
         Me.pic_fam4.TabStop = False
+        '
+        'base_date_label
+        '
+        Me.base_date_label.AutoSize = True
+        Me.base_date_label.Location = New System.Drawing.Point(8, 52)
+        Me.base_date_label.Name = "base_date_label"
+        Me.base_date_label.Size = New System.Drawing.Size(80, 12)
+        Me.base_date_label.TabIndex = 31
+        Me.base_date_label.Text = "基準日"
+        '
+        'last_up_date_label
+        '
+        Me.last_up_date_label.AutoSize = True
+        Me.last_up_date_label.Location = New System.Drawing.Point(94, 52)
+        Me.last_up_date_label.Name = "last_up_date_label"
+        Me.last_up_date_label.Size = New System.Drawing.Size(80, 12)
+        Me.last_up_date_label.TabIndex = 32
+        Me.last_up_date_label.Text = "最終更新日"
+        '
+        'closing_month_label
+        '
+        Me.closing_month_label.AutoSize = True
+        Me.closing_month_label.Location = New System.Drawing.Point(180, 52)
+        Me.closing_month_label.Name = "closing_month_label"
+        Me.closing_month_label.Size = New System.Drawing.Size(40, 12)
+        Me.closing_month_label.TabIndex = 33
+        Me.closing_month_label.Text = "決算月"
+        '
+        'lifeplan_income_label
+        '
+        Me.lifeplan_income_label.AutoSize = True
+        Me.lifeplan_income_label.Location = New System.Drawing.Point(226, 52)
+        Me.lifeplan_income_label.Name = "lifeplan_income_label"
+        Me.lifeplan_income_label.Size = New System.Drawing.Size(90, 12)
+        Me.lifeplan_income_label.TabIndex = 34
+        Me.lifeplan_income_label.Text = "総収入"
+        '
+        'lifeplan_pay_label
+        '
+        Me.lifeplan_pay_label.AutoSize = True
+        Me.lifeplan_pay_label.Location = New System.Drawing.Point(322, 52)
+        Me.lifeplan_pay_label.Name = "lifeplan_pay_label"
+        Me.lifeplan_pay_label.Size = New System.Drawing.Size(90, 12)
+        Me.lifeplan_pay_label.TabIndex = 35
+        Me.lifeplan_pay_label.Text = "総支出"
         '
         'ファイルToolStripMenuItem
         '
