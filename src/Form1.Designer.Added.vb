@@ -81,6 +81,17 @@ Partial Class Form1
     Friend WithEvents subeme_leisure_chg_combo As System.Windows.Forms.ComboBox
     Friend WithEvents subeme_second_life_chg As System.Windows.Forms.TextBox
     Friend WithEvents subeme_second_life_chg_combo As System.Windows.Forms.ComboBox
+    Friend WithEvents maineme_durable_goods_chg_label As System.Windows.Forms.Label
+    Friend WithEvents maineme_leisure_chg_label As System.Windows.Forms.Label
+    Friend WithEvents maineme_second_life_chg_label As System.Windows.Forms.Label
+    Friend WithEvents maininc_durable_goods_chg_label As System.Windows.Forms.Label
+    Friend WithEvents maininc_leisure_chg_label As System.Windows.Forms.Label
+    Friend WithEvents maininc_second_life_chg_label As System.Windows.Forms.Label
+    Friend WithEvents subeme_durable_goods_chg_label As System.Windows.Forms.Label
+    Friend WithEvents subeme_leisure_chg_label As System.Windows.Forms.Label
+    Friend WithEvents subeme_second_life_chg_label As System.Windows.Forms.Label
+    Friend WithEvents loan_allyear_label As System.Windows.Forms.Label
+    Friend WithEvents eme_loan_label As System.Windows.Forms.Label
     Friend WithEvents Food_budget_label As System.Windows.Forms.Label
     Friend WithEvents Utilities_cost_label As System.Windows.Forms.Label
     Friend WithEvents Line_news_cost_label As System.Windows.Forms.Label

@@ -141,7 +141,7 @@ Partial Class Form1
         Me.profile_birthday_colum.DataPropertyName = "fam_birthday"
         Me.profile_birthday_colum.HeaderText = "生年月日"
         Me.profile_birthday_colum.Name = "profile_birthday_colum"
-        Me.profile_birthday_colum.Width = 66
+        Me.profile_birthday_colum.Width = 90
         '
         'profile_age_colum
         '
@@ -272,7 +272,7 @@ Partial Class Form1
         Me.all_in_fs_no_colum.DataPropertyName = "all_in_fs_no"
         Me.all_in_fs_no_colum.HeaderText = "対象者"
         Me.all_in_fs_no_colum.Name = "all_in_fs_no_colum"
-        Me.all_in_fs_no_colum.Width = 60
+        Me.all_in_fs_no_colum.Width = 90
         '
         'all_in_startage_colum
         '
@@ -469,7 +469,7 @@ Partial Class Form1
         Me.othincome_fsno_colum.HeaderText = "対象者"
         Me.othincome_fsno_colum.Name = "othincome_fsno_colum"
         Me.othincome_fsno_colum.ValueMember = "fam_name"
-        Me.othincome_fsno_colum.Width = 60
+        Me.othincome_fsno_colum.Width = 90
         '
         'othincome_startage_colum
         '
@@ -669,7 +669,7 @@ Partial Class Form1
         Me.reinterd_fsno_colum.HeaderText = "対象者"
         Me.reinterd_fsno_colum.Name = "reinterd_fsno_colum"
         Me.reinterd_fsno_colum.ValueMember = "fam_name"
-        Me.reinterd_fsno_colum.Width = 60
+        Me.reinterd_fsno_colum.Width = 90
         '
         'reinterd_startage_colum
         '
@@ -855,7 +855,7 @@ Partial Class Form1
         Me.tmpincome_fsno_colum.HeaderText = "対象者"
         Me.tmpincome_fsno_colum.Name = "tmpincome_fsno_colum"
         Me.tmpincome_fsno_colum.ValueMember = "fam_name"
-        Me.tmpincome_fsno_colum.Width = 60
+        Me.tmpincome_fsno_colum.Width = 90
         '
         'tmpincome_startage_colum
         '
@@ -1045,7 +1045,7 @@ Partial Class Form1
         Me.anoincome_fsno_colum.HeaderText = "対象者"
         Me.anoincome_fsno_colum.Name = "anoincome_fsno_colum"
         Me.anoincome_fsno_colum.ValueMember = "fam_name"
-        Me.anoincome_fsno_colum.Width = 60
+        Me.anoincome_fsno_colum.Width = 90
         '
         'anoincome_startage_colum
         '
@@ -1228,7 +1228,7 @@ Partial Class Form1
         Me.socins_fsno_colum.HeaderText = "対象者"
         Me.socins_fsno_colum.Name = "socins_fsno_colum"
         Me.socins_fsno_colum.ValueMember = "fam_name"
-        Me.socins_fsno_colum.Width = 60
+        Me.socins_fsno_colum.Width = 90
         '
         'socins_socinsval_colum
         '
@@ -1404,7 +1404,7 @@ Partial Class Form1
         Me.tax_fsno_colum.HeaderText = "対象者"
         Me.tax_fsno_colum.Name = "tax_fsno_colum"
         Me.tax_fsno_colum.ValueMember = "fam_name"
-        Me.tax_fsno_colum.Width = 60
+        Me.tax_fsno_colum.Width = 90
         '
         'tax_taxval_colum
         '
@@ -1627,7 +1627,7 @@ Partial Class Form1
         Me.payment_panel.Controls.Add(Me.payment_group)
         Me.payment_panel.Location = New System.Drawing.Point(3, 3)
         Me.payment_panel.Name = "payment_panel"
-        Me.payment_panel.Size = New System.Drawing.Size(969, 409)
+        Me.payment_panel.Size = New System.Drawing.Size(969, 275)
         Me.payment_panel.TabIndex = 0
         '
         'payment_group
@@ -1639,7 +1639,7 @@ Partial Class Form1
         Me.payment_group.Controls.Add(Me.payment_all_panel)
         Me.payment_group.Location = New System.Drawing.Point(3, 3)
         Me.payment_group.Name = "payment_group"
-        Me.payment_group.Size = New System.Drawing.Size(963, 399)
+        Me.payment_group.Size = New System.Drawing.Size(963, 265)
         Me.payment_group.TabIndex = 0
         Me.payment_group.TabStop = False
         Me.payment_group.Text = " 支出 "
@@ -1669,11 +1669,12 @@ Partial Class Form1
         Me.payment_datalist.AllowUserToResizeRows = False
         Me.payment_datalist.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.payment_datalist.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.payment_name_colum, Me.payment_value_colum})
-        Me.payment_datalist.Location = New System.Drawing.Point(6, 38)
+        Me.payment_datalist.Location = New System.Drawing.Point(0, 0)
         Me.payment_datalist.Name = "payment_datalist"
         Me.payment_datalist.RowTemplate.Height = 21
-        Me.payment_datalist.Size = New System.Drawing.Size(951, 130)
+        Me.payment_datalist.Size = New System.Drawing.Size(1, 1)
         Me.payment_datalist.TabIndex = 2
+        Me.payment_datalist.Visible = False
         '
         'payment_name_colum
         '
@@ -1703,7 +1704,7 @@ Partial Class Form1
         Me.payment_group_panel.Controls.Add(Me.Conv_goods_cost_panel)
         Me.payment_group_panel.Controls.Add(Me.Food_budget_panel)
         Me.payment_group_panel.Controls.Add(Me.payment_value_panel)
-        Me.payment_group_panel.Location = New System.Drawing.Point(6, 172)
+        Me.payment_group_panel.Location = New System.Drawing.Point(6, 38)
         Me.payment_group_panel.Name = "payment_group_panel"
         Me.payment_group_panel.Size = New System.Drawing.Size(951, 184)
         Me.payment_group_panel.TabIndex = 3
@@ -2008,7 +2009,7 @@ Partial Class Form1
         Me.payment_all_panel.Controls.Add(Me.payment_yearall_label)
         Me.payment_all_panel.Controls.Add(Me.payment_year_all)
         Me.payment_all_panel.Controls.Add(Me.payment_yearall_unit_label)
-        Me.payment_all_panel.Location = New System.Drawing.Point(6, 360)
+        Me.payment_all_panel.Location = New System.Drawing.Point(6, 226)
         Me.payment_all_panel.Name = "payment_all_panel"
         Me.payment_all_panel.Size = New System.Drawing.Size(366, 29)
         Me.payment_all_panel.TabIndex = 4
@@ -2069,7 +2070,7 @@ Partial Class Form1
         '
         'payment_end_panel
         '
-        Me.payment_end_panel.Location = New System.Drawing.Point(3, 416)
+        Me.payment_end_panel.Location = New System.Drawing.Point(3, 282)
         Me.payment_end_panel.Name = "payment_end_panel"
         Me.payment_end_panel.Size = New System.Drawing.Size(969, 2)
         Me.payment_end_panel.TabIndex = 1
@@ -2832,8 +2833,8 @@ Partial Class Form1
         '
         'child_lifeeve_tab_panel
         '
-        Me.child_lifeeve_tab_panel.Controls.Add(Me.child_edu_panel)
         Me.child_lifeeve_tab_panel.Controls.Add(Me.child_mar_panel)
+        Me.child_lifeeve_tab_panel.Controls.Add(Me.child_edu_panel)
         Me.child_lifeeve_tab_panel.Dock = System.Windows.Forms.DockStyle.Fill
         Me.child_lifeeve_tab_panel.AutoScroll = True
         Me.child_lifeeve_tab_panel.Name = "child_lifeeve_tab_panel"
@@ -2841,28 +2842,36 @@ Partial Class Form1
         '
         'child_edu_panel
         '
+        Me.child_edu_panel.AutoSize = True
+        Me.child_edu_panel.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
         Me.child_edu_panel.Controls.Add(Me.child_edu_group)
+        Me.child_edu_panel.Dock = System.Windows.Forms.DockStyle.Top
         Me.child_edu_panel.Location = New System.Drawing.Point(3, 3)
         Me.child_edu_panel.Name = "child_edu_panel"
+        Me.child_edu_panel.Padding = New System.Windows.Forms.Padding(3, 3, 3, 3)
         Me.child_edu_panel.Size = New System.Drawing.Size(969, 1111)
         Me.child_edu_panel.TabIndex = 0
         '
         'child_edu_group
         '
+        Me.child_edu_group.AutoSize = True
+        Me.child_edu_group.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
         Me.child_edu_group.Controls.Add(Me.child_edu_chk)
         Me.child_edu_group.Controls.Add(Me.child_edu_kind_att_label)
         Me.child_edu_group.Controls.Add(Me.Label1)
-        Me.child_edu_group.Controls.Add(Me.chi_edu3)
-        Me.child_edu_group.Controls.Add(Me.chi_edu1)
-        Me.child_edu_group.Controls.Add(Me.chi_edu2)
-        Me.child_edu_group.Controls.Add(Me.chi_edu4)
-        Me.child_edu_group.Controls.Add(Me.chi_edu5)
-        Me.child_edu_group.Controls.Add(Me.chi_edu6)
-        Me.child_edu_group.Controls.Add(Me.chi_edu7)
-        Me.child_edu_group.Controls.Add(Me.chi_edu8)
         Me.child_edu_group.Controls.Add(Me.child_edu_all_panel)
+        Me.child_edu_group.Controls.Add(Me.chi_edu8)
+        Me.child_edu_group.Controls.Add(Me.chi_edu7)
+        Me.child_edu_group.Controls.Add(Me.chi_edu6)
+        Me.child_edu_group.Controls.Add(Me.chi_edu5)
+        Me.child_edu_group.Controls.Add(Me.chi_edu4)
+        Me.child_edu_group.Controls.Add(Me.chi_edu3)
+        Me.child_edu_group.Controls.Add(Me.chi_edu2)
+        Me.child_edu_group.Controls.Add(Me.chi_edu1)
+        Me.child_edu_group.Dock = System.Windows.Forms.DockStyle.Top
         Me.child_edu_group.Location = New System.Drawing.Point(3, 3)
         Me.child_edu_group.Name = "child_edu_group"
+        Me.child_edu_group.Padding = New System.Windows.Forms.Padding(6, 25, 6, 6)
         Me.child_edu_group.Size = New System.Drawing.Size(963, 1101)
         Me.child_edu_group.TabIndex = 0
         Me.child_edu_group.TabStop = False
@@ -2897,497 +2906,6 @@ Partial Class Form1
         Me.Label1.TabIndex = 2
         Me.Label1.Visible = False
         '
-        'chi_edu3
-        '
-        Me.chi_edu3.Controls.Add(Me.chi_edu_grade_label3)
-        Me.chi_edu3.Controls.Add(Me.chi_edu_year_label3)
-        Me.chi_edu3.Controls.Add(Me.chi_edu_year_text3)
-        Me.chi_edu3.Controls.Add(Me.chi_edu_status_label3)
-        Me.chi_edu3.Controls.Add(Me.chi_edu_status_combo3)
-        Me.chi_edu3.Controls.Add(Me.chi_edu_fs_age_label3)
-        Me.chi_edu3.Controls.Add(Me.chi_edu_age_label3)
-        Me.chi_edu3.Controls.Add(Me.chi_edu_fsno_label3)
-        Me.chi_edu3.Controls.Add(Me.chi_edu_fsno_text3)
-        Me.chi_edu3.Controls.Add(Me.chi_edu_school_val_panel3)
-        Me.chi_edu3.Controls.Add(Me.chi_edu_school_type_panel3)
-        Me.chi_edu3.Controls.Add(Me.chi_edu_all_val_panel3)
-        Me.chi_edu3.Location = New System.Drawing.Point(6, 38)
-        Me.chi_edu3.Name = "chi_edu3"
-        Me.chi_edu3.Size = New System.Drawing.Size(951, 124)
-        Me.chi_edu3.TabIndex = 3
-        '
-        'chi_edu_grade_label3
-        '
-        Me.chi_edu_grade_label3.AutoSize = True
-        Me.chi_edu_grade_label3.Location = New System.Drawing.Point(413, 8)
-        Me.chi_edu_grade_label3.Name = "chi_edu_grade_label3"
-        Me.chi_edu_grade_label3.Size = New System.Drawing.Size(30, 12)
-        Me.chi_edu_grade_label3.TabIndex = 0
-        Me.chi_edu_grade_label3.Text = "年生"
-        '
-        'chi_edu_year_label3
-        '
-        Me.chi_edu_year_label3.AutoSize = True
-        Me.chi_edu_year_label3.Location = New System.Drawing.Point(351, 8)
-        Me.chi_edu_year_label3.Name = "chi_edu_year_label3"
-        Me.chi_edu_year_label3.Size = New System.Drawing.Size(30, 12)
-        Me.chi_edu_year_label3.TabIndex = 1
-        Me.chi_edu_year_label3.Text = "学年"
-        '
-        'chi_edu_year_text3
-        '
-        Me.chi_edu_year_text3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Child_edu_tbl3BindingSource, "sch_status_grade", True))
-        Me.chi_edu_year_text3.Location = New System.Drawing.Point(387, 8)
-        Me.chi_edu_year_text3.Name = "chi_edu_year_text3"
-        Me.chi_edu_year_text3.Size = New System.Drawing.Size(20, 12)
-        Me.chi_edu_year_text3.TabIndex = 2
-        '
-        'chi_edu_status_label3
-        '
-        Me.chi_edu_status_label3.AutoSize = True
-        Me.chi_edu_status_label3.Location = New System.Drawing.Point(229, 8)
-        Me.chi_edu_status_label3.Name = "chi_edu_status_label3"
-        Me.chi_edu_status_label3.Size = New System.Drawing.Size(50, 12)
-        Me.chi_edu_status_label3.TabIndex = 3
-        Me.chi_edu_status_label3.Text = "就学状況"
-        '
-        'chi_edu_status_combo3
-        '
-        Me.chi_edu_status_combo3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Child_edu_tbl3BindingSource, "sch_status_mno", True))
-        Me.chi_edu_status_combo3.Location = New System.Drawing.Point(285, 8)
-        Me.chi_edu_status_combo3.Name = "chi_edu_status_combo3"
-        Me.chi_edu_status_combo3.Size = New System.Drawing.Size(60, 12)
-        Me.chi_edu_status_combo3.TabIndex = 4
-        '
-        'chi_edu_fs_age_label3
-        '
-        Me.chi_edu_fs_age_label3.AutoSize = True
-        Me.chi_edu_fs_age_label3.Location = New System.Drawing.Point(183, 8)
-        Me.chi_edu_fs_age_label3.Name = "chi_edu_fs_age_label3"
-        Me.chi_edu_fs_age_label3.Size = New System.Drawing.Size(40, 12)
-        Me.chi_edu_fs_age_label3.TabIndex = 5
-        '
-        'chi_edu_age_label3
-        '
-        Me.chi_edu_age_label3.AutoSize = True
-        Me.chi_edu_age_label3.Location = New System.Drawing.Point(147, 8)
-        Me.chi_edu_age_label3.Name = "chi_edu_age_label3"
-        Me.chi_edu_age_label3.Size = New System.Drawing.Size(30, 12)
-        Me.chi_edu_age_label3.TabIndex = 6
-        Me.chi_edu_age_label3.Text = "年齢"
-        '
-        'chi_edu_fsno_label3
-        '
-        Me.chi_edu_fsno_label3.AutoSize = True
-        Me.chi_edu_fsno_label3.Location = New System.Drawing.Point(5, 8)
-        Me.chi_edu_fsno_label3.Name = "chi_edu_fsno_label3"
-        Me.chi_edu_fsno_label3.Size = New System.Drawing.Size(40, 12)
-        Me.chi_edu_fsno_label3.TabIndex = 7
-        Me.chi_edu_fsno_label3.Text = "お子様"
-        '
-        'chi_edu_fsno_text3
-        '
-        Me.chi_edu_fsno_text3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Child_edu_tbl3BindingSource, "child_edu_fs_no", True))
-        Me.chi_edu_fsno_text3.Location = New System.Drawing.Point(51, 8)
-        Me.chi_edu_fsno_text3.Name = "chi_edu_fsno_text3"
-        Me.chi_edu_fsno_text3.Size = New System.Drawing.Size(90, 12)
-        Me.chi_edu_fsno_text3.TabIndex = 8
-        '
-        'chi_edu_school_val_panel3
-        '
-        Me.chi_edu_school_val_panel3.Controls.Add(Me.chi_edu_kind_school_val3)
-        Me.chi_edu_school_val_panel3.Controls.Add(Me.chi_edu_colleges_val_label3)
-        Me.chi_edu_school_val_panel3.Controls.Add(Me.chi_edu_college_val_det_btn3)
-        Me.chi_edu_school_val_panel3.Controls.Add(Me.chi_edu_college_val_label3)
-        Me.chi_edu_school_val_panel3.Controls.Add(Me.chi_edu_high_val_det_btn3)
-        Me.chi_edu_school_val_panel3.Controls.Add(Me.chi_edu_high_val_label3)
-        Me.chi_edu_school_val_panel3.Controls.Add(Me.chi_edu_mid_val_det_btn3)
-        Me.chi_edu_school_val_panel3.Controls.Add(Me.chi_edu_mid_val_label3)
-        Me.chi_edu_school_val_panel3.Controls.Add(Me.chi_edu_ele_val_det_btn3)
-        Me.chi_edu_school_val_panel3.Controls.Add(Me.chi_edu_ele_val_label3)
-        Me.chi_edu_school_val_panel3.Controls.Add(Me.chi_edu_kind_val_det_btn3)
-        Me.chi_edu_school_val_panel3.Controls.Add(Me.chi_edu_kind_val_label3)
-        Me.chi_edu_school_val_panel3.Controls.Add(Me.chi_edu_school_val_label3)
-        Me.chi_edu_school_val_panel3.Controls.Add(Me.chi_edu_high_school_val3)
-        Me.chi_edu_school_val_panel3.Controls.Add(Me.chi_edu_college_school_val3)
-        Me.chi_edu_school_val_panel3.Controls.Add(Me.chi_edu_ele_school_val3)
-        Me.chi_edu_school_val_panel3.Controls.Add(Me.chi_edu_all_val_label3)
-        Me.chi_edu_school_val_panel3.Controls.Add(Me.chi_edu_mid_school_val3)
-        Me.chi_edu_school_val_panel3.Controls.Add(Me.chi_edu_school_test_val_btn3)
-        Me.chi_edu_school_val_panel3.Location = New System.Drawing.Point(3, 74)
-        Me.chi_edu_school_val_panel3.Name = "chi_edu_school_val_panel3"
-        Me.chi_edu_school_val_panel3.Size = New System.Drawing.Size(845, 46)
-        Me.chi_edu_school_val_panel3.TabIndex = 9
-        '
-        'chi_edu_kind_school_val3
-        '
-        Me.chi_edu_kind_school_val3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Child_edu_tbl3BindingSource, "kind_school_val", True))
-        Me.chi_edu_kind_school_val3.Location = New System.Drawing.Point(70, 19)
-        Me.chi_edu_kind_school_val3.Name = "chi_edu_kind_school_val3"
-        Me.chi_edu_kind_school_val3.Size = New System.Drawing.Size(58, 19)
-        Me.chi_edu_kind_school_val3.TabIndex = 0
-        '
-        'chi_edu_colleges_val_label3
-        '
-        Me.chi_edu_colleges_val_label3.AutoSize = True
-        Me.chi_edu_colleges_val_label3.Location = New System.Drawing.Point(620, 3)
-        Me.chi_edu_colleges_val_label3.Name = "chi_edu_colleges_val_label3"
-        Me.chi_edu_colleges_val_label3.Size = New System.Drawing.Size(100, 12)
-        Me.chi_edu_colleges_val_label3.TabIndex = 1
-        Me.chi_edu_colleges_val_label3.Text = "大学等"
-        '
-        'chi_edu_college_val_det_btn3
-        '
-        Me.chi_edu_college_val_det_btn3.Location = New System.Drawing.Point(570, 18)
-        Me.chi_edu_college_val_det_btn3.Name = "chi_edu_college_val_det_btn3"
-        Me.chi_edu_college_val_det_btn3.Size = New System.Drawing.Size(40, 21)
-        Me.chi_edu_college_val_det_btn3.TabIndex = 2
-        Me.chi_edu_college_val_det_btn3.Text = "詳細"
-        Me.chi_edu_college_val_det_btn3.UseVisualStyleBackColor = True
-        '
-        'chi_edu_college_val_label3
-        '
-        Me.chi_edu_college_val_label3.AutoSize = True
-        Me.chi_edu_college_val_label3.Location = New System.Drawing.Point(510, 3)
-        Me.chi_edu_college_val_label3.Name = "chi_edu_college_val_label3"
-        Me.chi_edu_college_val_label3.Size = New System.Drawing.Size(100, 12)
-        Me.chi_edu_college_val_label3.TabIndex = 3
-        Me.chi_edu_college_val_label3.Text = "大学"
-        '
-        'chi_edu_high_val_det_btn3
-        '
-        Me.chi_edu_high_val_det_btn3.Location = New System.Drawing.Point(460, 18)
-        Me.chi_edu_high_val_det_btn3.Name = "chi_edu_high_val_det_btn3"
-        Me.chi_edu_high_val_det_btn3.Size = New System.Drawing.Size(40, 21)
-        Me.chi_edu_high_val_det_btn3.TabIndex = 4
-        Me.chi_edu_high_val_det_btn3.Text = "詳細"
-        Me.chi_edu_high_val_det_btn3.UseVisualStyleBackColor = True
-        '
-        'chi_edu_high_val_label3
-        '
-        Me.chi_edu_high_val_label3.AutoSize = True
-        Me.chi_edu_high_val_label3.Location = New System.Drawing.Point(400, 3)
-        Me.chi_edu_high_val_label3.Name = "chi_edu_high_val_label3"
-        Me.chi_edu_high_val_label3.Size = New System.Drawing.Size(100, 12)
-        Me.chi_edu_high_val_label3.TabIndex = 5
-        Me.chi_edu_high_val_label3.Text = "高校"
-        '
-        'chi_edu_mid_val_det_btn3
-        '
-        Me.chi_edu_mid_val_det_btn3.Location = New System.Drawing.Point(350, 18)
-        Me.chi_edu_mid_val_det_btn3.Name = "chi_edu_mid_val_det_btn3"
-        Me.chi_edu_mid_val_det_btn3.Size = New System.Drawing.Size(40, 21)
-        Me.chi_edu_mid_val_det_btn3.TabIndex = 6
-        Me.chi_edu_mid_val_det_btn3.Text = "詳細"
-        Me.chi_edu_mid_val_det_btn3.UseVisualStyleBackColor = True
-        '
-        'chi_edu_mid_val_label3
-        '
-        Me.chi_edu_mid_val_label3.AutoSize = True
-        Me.chi_edu_mid_val_label3.Location = New System.Drawing.Point(290, 3)
-        Me.chi_edu_mid_val_label3.Name = "chi_edu_mid_val_label3"
-        Me.chi_edu_mid_val_label3.Size = New System.Drawing.Size(100, 12)
-        Me.chi_edu_mid_val_label3.TabIndex = 7
-        Me.chi_edu_mid_val_label3.Text = "中学校"
-        '
-        'chi_edu_ele_val_det_btn3
-        '
-        Me.chi_edu_ele_val_det_btn3.Location = New System.Drawing.Point(240, 18)
-        Me.chi_edu_ele_val_det_btn3.Name = "chi_edu_ele_val_det_btn3"
-        Me.chi_edu_ele_val_det_btn3.Size = New System.Drawing.Size(40, 21)
-        Me.chi_edu_ele_val_det_btn3.TabIndex = 8
-        Me.chi_edu_ele_val_det_btn3.Text = "詳細"
-        Me.chi_edu_ele_val_det_btn3.UseVisualStyleBackColor = True
-        '
-        'chi_edu_ele_val_label3
-        '
-        Me.chi_edu_ele_val_label3.AutoSize = True
-        Me.chi_edu_ele_val_label3.Location = New System.Drawing.Point(180, 3)
-        Me.chi_edu_ele_val_label3.Name = "chi_edu_ele_val_label3"
-        Me.chi_edu_ele_val_label3.Size = New System.Drawing.Size(100, 12)
-        Me.chi_edu_ele_val_label3.TabIndex = 9
-        Me.chi_edu_ele_val_label3.Text = "小学校"
-        '
-        'chi_edu_kind_val_det_btn3
-        '
-        Me.chi_edu_kind_val_det_btn3.Location = New System.Drawing.Point(130, 18)
-        Me.chi_edu_kind_val_det_btn3.Name = "chi_edu_kind_val_det_btn3"
-        Me.chi_edu_kind_val_det_btn3.Size = New System.Drawing.Size(40, 21)
-        Me.chi_edu_kind_val_det_btn3.TabIndex = 10
-        Me.chi_edu_kind_val_det_btn3.Text = "詳細"
-        Me.chi_edu_kind_val_det_btn3.UseVisualStyleBackColor = True
-        '
-        'chi_edu_kind_val_label3
-        '
-        Me.chi_edu_kind_val_label3.AutoSize = True
-        Me.chi_edu_kind_val_label3.Location = New System.Drawing.Point(70, 3)
-        Me.chi_edu_kind_val_label3.Name = "chi_edu_kind_val_label3"
-        Me.chi_edu_kind_val_label3.Size = New System.Drawing.Size(100, 12)
-        Me.chi_edu_kind_val_label3.TabIndex = 11
-        Me.chi_edu_kind_val_label3.Text = "幼稚園"
-        '
-        'chi_edu_school_val_label3
-        '
-        Me.chi_edu_school_val_label3.AutoSize = True
-        Me.chi_edu_school_val_label3.Location = New System.Drawing.Point(5, 24)
-        Me.chi_edu_school_val_label3.Name = "chi_edu_school_val_label3"
-        Me.chi_edu_school_val_label3.Size = New System.Drawing.Size(60, 12)
-        Me.chi_edu_school_val_label3.TabIndex = 12
-        Me.chi_edu_school_val_label3.Text = "教育費"
-        '
-        'chi_edu_high_school_val3
-        '
-        Me.chi_edu_high_school_val3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Child_edu_tbl3BindingSource, "high_school_val", True))
-        Me.chi_edu_high_school_val3.Location = New System.Drawing.Point(400, 19)
-        Me.chi_edu_high_school_val3.Name = "chi_edu_high_school_val3"
-        Me.chi_edu_high_school_val3.Size = New System.Drawing.Size(58, 19)
-        Me.chi_edu_high_school_val3.TabIndex = 13
-        '
-        'chi_edu_college_school_val3
-        '
-        Me.chi_edu_college_school_val3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Child_edu_tbl3BindingSource, "univ_school_val", True))
-        Me.chi_edu_college_school_val3.Location = New System.Drawing.Point(510, 19)
-        Me.chi_edu_college_school_val3.Name = "chi_edu_college_school_val3"
-        Me.chi_edu_college_school_val3.Size = New System.Drawing.Size(58, 19)
-        Me.chi_edu_college_school_val3.TabIndex = 14
-        '
-        'chi_edu_ele_school_val3
-        '
-        Me.chi_edu_ele_school_val3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Child_edu_tbl3BindingSource, "ele_school_val", True))
-        Me.chi_edu_ele_school_val3.Location = New System.Drawing.Point(180, 19)
-        Me.chi_edu_ele_school_val3.Name = "chi_edu_ele_school_val3"
-        Me.chi_edu_ele_school_val3.Size = New System.Drawing.Size(58, 19)
-        Me.chi_edu_ele_school_val3.TabIndex = 15
-        '
-        'chi_edu_all_val_label3
-        '
-        Me.chi_edu_all_val_label3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Child_edu_tbl3BindingSource, "all_val", True))
-        Me.chi_edu_all_val_label3.Location = New System.Drawing.Point(3, 17)
-        Me.chi_edu_all_val_label3.Name = "chi_edu_all_val_label3"
-        Me.chi_edu_all_val_label3.Size = New System.Drawing.Size(80, 12)
-        Me.chi_edu_all_val_label3.TabIndex = 16
-        '
-        'chi_edu_mid_school_val3
-        '
-        Me.chi_edu_mid_school_val3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Child_edu_tbl3BindingSource, "mid_school_val", True))
-        Me.chi_edu_mid_school_val3.Location = New System.Drawing.Point(290, 19)
-        Me.chi_edu_mid_school_val3.Name = "chi_edu_mid_school_val3"
-        Me.chi_edu_mid_school_val3.Size = New System.Drawing.Size(58, 19)
-        Me.chi_edu_mid_school_val3.TabIndex = 17
-        '
-        'chi_edu_school_test_val_btn3
-        '
-        Me.chi_edu_school_test_val_btn3.Location = New System.Drawing.Point(620, 17)
-        Me.chi_edu_school_test_val_btn3.Name = "chi_edu_school_test_val_btn3"
-        Me.chi_edu_school_test_val_btn3.Size = New System.Drawing.Size(100, 23)
-        Me.chi_edu_school_test_val_btn3.TabIndex = 18
-        Me.chi_edu_school_test_val_btn3.Text = "教育費参考資料"
-        Me.chi_edu_school_test_val_btn3.UseVisualStyleBackColor = True
-        '
-        'chi_edu_school_type_panel3
-        '
-        Me.chi_edu_school_type_panel3.Controls.Add(Me.chi_edu_area_mno3)
-        Me.chi_edu_school_type_panel3.Controls.Add(Me.chi_edu_area_label3)
-        Me.chi_edu_school_type_panel3.Controls.Add(Me.chi_edu_study_mno3)
-        Me.chi_edu_school_type_panel3.Controls.Add(Me.chi_edu_colleges_label3)
-        Me.chi_edu_school_type_panel3.Controls.Add(Me.chi_edu_college_mno3)
-        Me.chi_edu_school_type_panel3.Controls.Add(Me.chi_edu_high_school_mno3)
-        Me.chi_edu_school_type_panel3.Controls.Add(Me.chi_edu_mid_school_mno3)
-        Me.chi_edu_school_type_panel3.Controls.Add(Me.chi_edu_ele_school_mno3)
-        Me.chi_edu_school_type_panel3.Controls.Add(Me.chi_edu_kind_school_mno3)
-        Me.chi_edu_school_type_panel3.Controls.Add(Me.chi_edu_school_type_label3)
-        Me.chi_edu_school_type_panel3.Controls.Add(Me.chi_edu_college_label3)
-        Me.chi_edu_school_type_panel3.Controls.Add(Me.chi_edu_high_school_label3)
-        Me.chi_edu_school_type_panel3.Controls.Add(Me.chi_edu_mid_school_label3)
-        Me.chi_edu_school_type_panel3.Controls.Add(Me.chi_edu_ele_school_label3)
-        Me.chi_edu_school_type_panel3.Controls.Add(Me.chi_edu_kind_school_label3)
-        Me.chi_edu_school_type_panel3.Location = New System.Drawing.Point(3, 26)
-        Me.chi_edu_school_type_panel3.Name = "chi_edu_school_type_panel3"
-        Me.chi_edu_school_type_panel3.Size = New System.Drawing.Size(941, 46)
-        Me.chi_edu_school_type_panel3.TabIndex = 10
-        '
-        'chi_edu_area_mno3
-        '
-        Me.chi_edu_area_mno3.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Child_edu_tbl3BindingSource, "area_mno", True))
-        Me.chi_edu_area_mno3.DataSource = Me.Areamst2BindingSource
-        Me.chi_edu_area_mno3.DisplayMember = "area_name"
-        Me.chi_edu_area_mno3.FormattingEnabled = True
-        Me.chi_edu_area_mno3.Location = New System.Drawing.Point(730, 19)
-        Me.chi_edu_area_mno3.Name = "chi_edu_area_mno3"
-        Me.chi_edu_area_mno3.Size = New System.Drawing.Size(100, 20)
-        Me.chi_edu_area_mno3.TabIndex = 0
-        Me.chi_edu_area_mno3.ValueMember = "area_name"
-        '
-        'chi_edu_area_label3
-        '
-        Me.chi_edu_area_label3.AutoSize = True
-        Me.chi_edu_area_label3.Location = New System.Drawing.Point(730, 3)
-        Me.chi_edu_area_label3.Name = "chi_edu_area_label3"
-        Me.chi_edu_area_label3.Size = New System.Drawing.Size(100, 12)
-        Me.chi_edu_area_label3.TabIndex = 1
-        Me.chi_edu_area_label3.Text = "住まい"
-        '
-        'chi_edu_study_mno3
-        '
-        Me.chi_edu_study_mno3.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Child_edu_tbl3BindingSource, "study_mno", True))
-        Me.chi_edu_study_mno3.DataSource = Me.Studymst2BindingSource
-        Me.chi_edu_study_mno3.DisplayMember = "study_name"
-        Me.chi_edu_study_mno3.FormattingEnabled = True
-        Me.chi_edu_study_mno3.Location = New System.Drawing.Point(620, 19)
-        Me.chi_edu_study_mno3.Name = "chi_edu_study_mno3"
-        Me.chi_edu_study_mno3.Size = New System.Drawing.Size(100, 20)
-        Me.chi_edu_study_mno3.TabIndex = 2
-        Me.chi_edu_study_mno3.ValueMember = "study_name"
-        '
-        'chi_edu_colleges_label3
-        '
-        Me.chi_edu_colleges_label3.AutoSize = True
-        Me.chi_edu_colleges_label3.Location = New System.Drawing.Point(620, 3)
-        Me.chi_edu_colleges_label3.Name = "chi_edu_colleges_label3"
-        Me.chi_edu_colleges_label3.Size = New System.Drawing.Size(100, 12)
-        Me.chi_edu_colleges_label3.TabIndex = 3
-        Me.chi_edu_colleges_label3.Text = "学部"
-        '
-        'chi_edu_college_mno3
-        '
-        Me.chi_edu_college_mno3.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Child_edu_tbl3BindingSource, "collenge_mno", True))
-        Me.chi_edu_college_mno3.DataSource = Me.Collengemst2BindingSource
-        Me.chi_edu_college_mno3.DisplayMember = "collenge_name"
-        Me.chi_edu_college_mno3.FormattingEnabled = True
-        Me.chi_edu_college_mno3.Location = New System.Drawing.Point(510, 19)
-        Me.chi_edu_college_mno3.Name = "chi_edu_college_mno3"
-        Me.chi_edu_college_mno3.Size = New System.Drawing.Size(100, 20)
-        Me.chi_edu_college_mno3.TabIndex = 4
-        Me.chi_edu_college_mno3.ValueMember = "collenge_name"
-        '
-        'chi_edu_high_school_mno3
-        '
-        Me.chi_edu_high_school_mno3.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Child_edu_tbl3BindingSource, "high_school_mno", True))
-        Me.chi_edu_high_school_mno3.DataSource = Me.Schoolmst2BindingSource1
-        Me.chi_edu_high_school_mno3.DisplayMember = "school_name"
-        Me.chi_edu_high_school_mno3.FormattingEnabled = True
-        Me.chi_edu_high_school_mno3.Location = New System.Drawing.Point(400, 19)
-        Me.chi_edu_high_school_mno3.Name = "chi_edu_high_school_mno3"
-        Me.chi_edu_high_school_mno3.Size = New System.Drawing.Size(100, 20)
-        Me.chi_edu_high_school_mno3.TabIndex = 5
-        Me.chi_edu_high_school_mno3.ValueMember = "school_name"
-        '
-        'chi_edu_mid_school_mno3
-        '
-        Me.chi_edu_mid_school_mno3.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Child_edu_tbl3BindingSource, "mid_school_mno", True))
-        Me.chi_edu_mid_school_mno3.DataSource = Me.Schoolmst12BindingSource
-        Me.chi_edu_mid_school_mno3.DisplayMember = "school_name"
-        Me.chi_edu_mid_school_mno3.FormattingEnabled = True
-        Me.chi_edu_mid_school_mno3.Location = New System.Drawing.Point(290, 19)
-        Me.chi_edu_mid_school_mno3.Name = "chi_edu_mid_school_mno3"
-        Me.chi_edu_mid_school_mno3.Size = New System.Drawing.Size(100, 20)
-        Me.chi_edu_mid_school_mno3.TabIndex = 6
-        Me.chi_edu_mid_school_mno3.ValueMember = "school_name"
-        '
-        'chi_edu_ele_school_mno3
-        '
-        Me.chi_edu_ele_school_mno3.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Child_edu_tbl3BindingSource, "ele_school_mno", True))
-        Me.chi_edu_ele_school_mno3.DataSource = Me.Schoolmst22BindingSource
-        Me.chi_edu_ele_school_mno3.DisplayMember = "school_name"
-        Me.chi_edu_ele_school_mno3.FormattingEnabled = True
-        Me.chi_edu_ele_school_mno3.Location = New System.Drawing.Point(180, 19)
-        Me.chi_edu_ele_school_mno3.Name = "chi_edu_ele_school_mno3"
-        Me.chi_edu_ele_school_mno3.Size = New System.Drawing.Size(100, 20)
-        Me.chi_edu_ele_school_mno3.TabIndex = 7
-        Me.chi_edu_ele_school_mno3.ValueMember = "school_name"
-        '
-        'chi_edu_kind_school_mno3
-        '
-        Me.chi_edu_kind_school_mno3.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Child_edu_tbl3BindingSource, "kind_school_mno", True))
-        Me.chi_edu_kind_school_mno3.DataSource = Me.Schoolmst32BindingSource
-        Me.chi_edu_kind_school_mno3.DisplayMember = "school_name"
-        Me.chi_edu_kind_school_mno3.FormattingEnabled = True
-        Me.chi_edu_kind_school_mno3.Location = New System.Drawing.Point(70, 19)
-        Me.chi_edu_kind_school_mno3.Name = "chi_edu_kind_school_mno3"
-        Me.chi_edu_kind_school_mno3.Size = New System.Drawing.Size(100, 20)
-        Me.chi_edu_kind_school_mno3.TabIndex = 8
-        Me.chi_edu_kind_school_mno3.ValueMember = "school_name"
-        '
-        'chi_edu_school_type_label3
-        '
-        Me.chi_edu_school_type_label3.AutoSize = True
-        Me.chi_edu_school_type_label3.Location = New System.Drawing.Point(5, 24)
-        Me.chi_edu_school_type_label3.Name = "chi_edu_school_type_label3"
-        Me.chi_edu_school_type_label3.Size = New System.Drawing.Size(60, 12)
-        Me.chi_edu_school_type_label3.TabIndex = 9
-        Me.chi_edu_school_type_label3.Text = "学校種別"
-        '
-        'chi_edu_college_label3
-        '
-        Me.chi_edu_college_label3.AutoSize = True
-        Me.chi_edu_college_label3.Location = New System.Drawing.Point(510, 3)
-        Me.chi_edu_college_label3.Name = "chi_edu_college_label3"
-        Me.chi_edu_college_label3.Size = New System.Drawing.Size(100, 12)
-        Me.chi_edu_college_label3.TabIndex = 10
-        Me.chi_edu_college_label3.Text = "大学"
-        '
-        'chi_edu_high_school_label3
-        '
-        Me.chi_edu_high_school_label3.AutoSize = True
-        Me.chi_edu_high_school_label3.Location = New System.Drawing.Point(400, 3)
-        Me.chi_edu_high_school_label3.Name = "chi_edu_high_school_label3"
-        Me.chi_edu_high_school_label3.Size = New System.Drawing.Size(100, 12)
-        Me.chi_edu_high_school_label3.TabIndex = 11
-        Me.chi_edu_high_school_label3.Text = "高校"
-        '
-        'chi_edu_mid_school_label3
-        '
-        Me.chi_edu_mid_school_label3.AutoSize = True
-        Me.chi_edu_mid_school_label3.Location = New System.Drawing.Point(290, 3)
-        Me.chi_edu_mid_school_label3.Name = "chi_edu_mid_school_label3"
-        Me.chi_edu_mid_school_label3.Size = New System.Drawing.Size(100, 12)
-        Me.chi_edu_mid_school_label3.TabIndex = 12
-        Me.chi_edu_mid_school_label3.Text = "中学校"
-        '
-        'chi_edu_ele_school_label3
-        '
-        Me.chi_edu_ele_school_label3.AutoSize = True
-        Me.chi_edu_ele_school_label3.Location = New System.Drawing.Point(180, 3)
-        Me.chi_edu_ele_school_label3.Name = "chi_edu_ele_school_label3"
-        Me.chi_edu_ele_school_label3.Size = New System.Drawing.Size(100, 12)
-        Me.chi_edu_ele_school_label3.TabIndex = 13
-        Me.chi_edu_ele_school_label3.Text = "小学校"
-        '
-        'chi_edu_kind_school_label3
-        '
-        Me.chi_edu_kind_school_label3.AutoSize = True
-        Me.chi_edu_kind_school_label3.Location = New System.Drawing.Point(70, 3)
-        Me.chi_edu_kind_school_label3.Name = "chi_edu_kind_school_label3"
-        Me.chi_edu_kind_school_label3.Size = New System.Drawing.Size(100, 12)
-        Me.chi_edu_kind_school_label3.TabIndex = 14
-        Me.chi_edu_kind_school_label3.Text = "幼稚園"
-        '
-        'chi_edu_all_val_panel3
-        '
-        Me.chi_edu_all_val_panel3.Controls.Add(Me.chi_edu_all_vals_label3)
-        Me.chi_edu_all_val_panel3.Controls.Add(Me.chi_edu_all_upval_label3)
-        Me.chi_edu_all_val_panel3.Location = New System.Drawing.Point(851, 74)
-        Me.chi_edu_all_val_panel3.Name = "chi_edu_all_val_panel3"
-        Me.chi_edu_all_val_panel3.Size = New System.Drawing.Size(91, 46)
-        Me.chi_edu_all_val_panel3.TabIndex = 11
-        '
-        'chi_edu_all_vals_label3
-        '
-        Me.chi_edu_all_vals_label3.AutoSize = True
-        Me.chi_edu_all_vals_label3.Location = New System.Drawing.Point(3, 3)
-        Me.chi_edu_all_vals_label3.Name = "chi_edu_all_vals_label3"
-        Me.chi_edu_all_vals_label3.Size = New System.Drawing.Size(60, 12)
-        Me.chi_edu_all_vals_label3.TabIndex = 0
-        Me.chi_edu_all_vals_label3.Text = "合計金額"
-        '
-        'chi_edu_all_upval_label3
-        '
-        Me.chi_edu_all_upval_label3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Child_edu_tbl3BindingSource, "upall_val", True))
-        Me.chi_edu_all_upval_label3.Location = New System.Drawing.Point(3, 30)
-        Me.chi_edu_all_upval_label3.Name = "chi_edu_all_upval_label3"
-        Me.chi_edu_all_upval_label3.Size = New System.Drawing.Size(80, 12)
-        Me.chi_edu_all_upval_label3.TabIndex = 1
-        '
         'chi_edu1
         '
         Me.chi_edu1.Controls.Add(Me.chi_edu_grade_label1)
@@ -3402,10 +2920,11 @@ Partial Class Form1
         Me.chi_edu1.Controls.Add(Me.chi_edu_school_val_panel1)
         Me.chi_edu1.Controls.Add(Me.chi_edu_school_type_panel1)
         Me.chi_edu1.Controls.Add(Me.chi_edu_all_val_panel1)
-        Me.chi_edu1.Location = New System.Drawing.Point(6, 166)
+        Me.chi_edu1.Dock = System.Windows.Forms.DockStyle.Top
+        Me.chi_edu1.Location = New System.Drawing.Point(6, 38)
         Me.chi_edu1.Name = "chi_edu1"
         Me.chi_edu1.Size = New System.Drawing.Size(951, 124)
-        Me.chi_edu1.TabIndex = 4
+        Me.chi_edu1.TabIndex = 3
         '
         'chi_edu_grade_label1
         '
@@ -3502,7 +3021,6 @@ Partial Class Form1
         Me.chi_edu_school_val_panel1.Controls.Add(Me.chi_edu_mid_school_val1)
         Me.chi_edu_school_val_panel1.Controls.Add(Me.chi_edu_ele_school_val1)
         Me.chi_edu_school_val_panel1.Controls.Add(Me.chi_edu_college_school_val1)
-        Me.chi_edu_school_val_panel1.Controls.Add(Me.chi_edu_all_val_label1)
         Me.chi_edu_school_val_panel1.Controls.Add(Me.chi_edu_high_school_val1)
         Me.chi_edu_school_val_panel1.Location = New System.Drawing.Point(3, 74)
         Me.chi_edu_school_val_panel1.Name = "chi_edu_school_val_panel1"
@@ -3649,21 +3167,13 @@ Partial Class Form1
         Me.chi_edu_college_school_val1.Size = New System.Drawing.Size(58, 19)
         Me.chi_edu_college_school_val1.TabIndex = 15
         '
-        'chi_edu_all_val_label1
-        '
-        Me.chi_edu_all_val_label1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Child_edu_tbl1BindingSource, "all_val", True))
-        Me.chi_edu_all_val_label1.Location = New System.Drawing.Point(3, 17)
-        Me.chi_edu_all_val_label1.Name = "chi_edu_all_val_label1"
-        Me.chi_edu_all_val_label1.Size = New System.Drawing.Size(80, 12)
-        Me.chi_edu_all_val_label1.TabIndex = 16
-        '
         'chi_edu_high_school_val1
         '
         Me.chi_edu_high_school_val1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Child_edu_tbl1BindingSource, "high_school_val", True))
         Me.chi_edu_high_school_val1.Location = New System.Drawing.Point(400, 19)
         Me.chi_edu_high_school_val1.Name = "chi_edu_high_school_val1"
         Me.chi_edu_high_school_val1.Size = New System.Drawing.Size(58, 19)
-        Me.chi_edu_high_school_val1.TabIndex = 17
+        Me.chi_edu_high_school_val1.TabIndex = 16
         '
         'chi_edu_school_type_panel1
         '
@@ -3846,6 +3356,7 @@ Partial Class Form1
         'chi_edu_all_val_panel1
         '
         Me.chi_edu_all_val_panel1.Controls.Add(Me.chi_edu_all_vals_label1)
+        Me.chi_edu_all_val_panel1.Controls.Add(Me.chi_edu_all_val_label1)
         Me.chi_edu_all_val_panel1.Controls.Add(Me.chi_edu_all_upval_label1)
         Me.chi_edu_all_val_panel1.Location = New System.Drawing.Point(851, 74)
         Me.chi_edu_all_val_panel1.Name = "chi_edu_all_val_panel1"
@@ -3861,13 +3372,21 @@ Partial Class Form1
         Me.chi_edu_all_vals_label1.TabIndex = 0
         Me.chi_edu_all_vals_label1.Text = "合計金額"
         '
+        'chi_edu_all_val_label1
+        '
+        Me.chi_edu_all_val_label1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Child_edu_tbl1BindingSource, "all_val", True))
+        Me.chi_edu_all_val_label1.Location = New System.Drawing.Point(3, 17)
+        Me.chi_edu_all_val_label1.Name = "chi_edu_all_val_label1"
+        Me.chi_edu_all_val_label1.Size = New System.Drawing.Size(80, 12)
+        Me.chi_edu_all_val_label1.TabIndex = 1
+        '
         'chi_edu_all_upval_label1
         '
         Me.chi_edu_all_upval_label1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Child_edu_tbl1BindingSource, "upall_val", True))
         Me.chi_edu_all_upval_label1.Location = New System.Drawing.Point(3, 30)
         Me.chi_edu_all_upval_label1.Name = "chi_edu_all_upval_label1"
         Me.chi_edu_all_upval_label1.Size = New System.Drawing.Size(80, 12)
-        Me.chi_edu_all_upval_label1.TabIndex = 1
+        Me.chi_edu_all_upval_label1.TabIndex = 2
         '
         'chi_edu2
         '
@@ -3883,10 +3402,11 @@ Partial Class Form1
         Me.chi_edu2.Controls.Add(Me.chi_edu_school_type_panel2)
         Me.chi_edu2.Controls.Add(Me.chi_edu_school_val_panel2)
         Me.chi_edu2.Controls.Add(Me.chi_edu_all_val_panel2)
-        Me.chi_edu2.Location = New System.Drawing.Point(6, 294)
+        Me.chi_edu2.Dock = System.Windows.Forms.DockStyle.Top
+        Me.chi_edu2.Location = New System.Drawing.Point(6, 166)
         Me.chi_edu2.Name = "chi_edu2"
         Me.chi_edu2.Size = New System.Drawing.Size(951, 124)
-        Me.chi_edu2.TabIndex = 5
+        Me.chi_edu2.TabIndex = 4
         '
         'chi_edu_grade_label2
         '
@@ -4161,7 +3681,6 @@ Partial Class Form1
         Me.chi_edu_school_val_panel2.Controls.Add(Me.chi_edu_college_val_label2)
         Me.chi_edu_school_val_panel2.Controls.Add(Me.chi_edu_high_val_det_btn2)
         Me.chi_edu_school_val_panel2.Controls.Add(Me.chi_edu_high_val_label2)
-        Me.chi_edu_school_val_panel2.Controls.Add(Me.chi_edu_all_val_label2)
         Me.chi_edu_school_val_panel2.Controls.Add(Me.chi_edu_mid_school_val2)
         Me.chi_edu_school_val_panel2.Controls.Add(Me.chi_edu_school_test_val_btn2)
         Me.chi_edu_school_val_panel2.Location = New System.Drawing.Point(3, 74)
@@ -4309,34 +3828,27 @@ Partial Class Form1
         Me.chi_edu_high_val_label2.TabIndex = 15
         Me.chi_edu_high_val_label2.Text = "高校"
         '
-        'chi_edu_all_val_label2
-        '
-        Me.chi_edu_all_val_label2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Child_edu_tbl2BindingSource, "all_val", True))
-        Me.chi_edu_all_val_label2.Location = New System.Drawing.Point(3, 17)
-        Me.chi_edu_all_val_label2.Name = "chi_edu_all_val_label2"
-        Me.chi_edu_all_val_label2.Size = New System.Drawing.Size(80, 12)
-        Me.chi_edu_all_val_label2.TabIndex = 16
-        '
         'chi_edu_mid_school_val2
         '
         Me.chi_edu_mid_school_val2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Child_edu_tbl2BindingSource, "mid_school_val", True))
         Me.chi_edu_mid_school_val2.Location = New System.Drawing.Point(290, 19)
         Me.chi_edu_mid_school_val2.Name = "chi_edu_mid_school_val2"
         Me.chi_edu_mid_school_val2.Size = New System.Drawing.Size(58, 19)
-        Me.chi_edu_mid_school_val2.TabIndex = 17
+        Me.chi_edu_mid_school_val2.TabIndex = 16
         '
         'chi_edu_school_test_val_btn2
         '
         Me.chi_edu_school_test_val_btn2.Location = New System.Drawing.Point(620, 17)
         Me.chi_edu_school_test_val_btn2.Name = "chi_edu_school_test_val_btn2"
         Me.chi_edu_school_test_val_btn2.Size = New System.Drawing.Size(100, 23)
-        Me.chi_edu_school_test_val_btn2.TabIndex = 18
+        Me.chi_edu_school_test_val_btn2.TabIndex = 17
         Me.chi_edu_school_test_val_btn2.Text = "教育費参考資料"
         Me.chi_edu_school_test_val_btn2.UseVisualStyleBackColor = True
         '
         'chi_edu_all_val_panel2
         '
         Me.chi_edu_all_val_panel2.Controls.Add(Me.chi_edu_all_vals_label2)
+        Me.chi_edu_all_val_panel2.Controls.Add(Me.chi_edu_all_val_label2)
         Me.chi_edu_all_val_panel2.Controls.Add(Me.chi_edu_all_upval_label2)
         Me.chi_edu_all_val_panel2.Location = New System.Drawing.Point(851, 74)
         Me.chi_edu_all_val_panel2.Name = "chi_edu_all_val_panel2"
@@ -4352,13 +3864,513 @@ Partial Class Form1
         Me.chi_edu_all_vals_label2.TabIndex = 0
         Me.chi_edu_all_vals_label2.Text = "合計金額"
         '
+        'chi_edu_all_val_label2
+        '
+        Me.chi_edu_all_val_label2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Child_edu_tbl2BindingSource, "all_val", True))
+        Me.chi_edu_all_val_label2.Location = New System.Drawing.Point(3, 17)
+        Me.chi_edu_all_val_label2.Name = "chi_edu_all_val_label2"
+        Me.chi_edu_all_val_label2.Size = New System.Drawing.Size(80, 12)
+        Me.chi_edu_all_val_label2.TabIndex = 1
+        '
         'chi_edu_all_upval_label2
         '
         Me.chi_edu_all_upval_label2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Child_edu_tbl2BindingSource, "upall_val", True))
         Me.chi_edu_all_upval_label2.Location = New System.Drawing.Point(3, 30)
         Me.chi_edu_all_upval_label2.Name = "chi_edu_all_upval_label2"
         Me.chi_edu_all_upval_label2.Size = New System.Drawing.Size(80, 12)
-        Me.chi_edu_all_upval_label2.TabIndex = 1
+        Me.chi_edu_all_upval_label2.TabIndex = 2
+        '
+        'chi_edu3
+        '
+        Me.chi_edu3.Controls.Add(Me.chi_edu_grade_label3)
+        Me.chi_edu3.Controls.Add(Me.chi_edu_year_label3)
+        Me.chi_edu3.Controls.Add(Me.chi_edu_year_text3)
+        Me.chi_edu3.Controls.Add(Me.chi_edu_status_label3)
+        Me.chi_edu3.Controls.Add(Me.chi_edu_status_combo3)
+        Me.chi_edu3.Controls.Add(Me.chi_edu_fs_age_label3)
+        Me.chi_edu3.Controls.Add(Me.chi_edu_age_label3)
+        Me.chi_edu3.Controls.Add(Me.chi_edu_fsno_label3)
+        Me.chi_edu3.Controls.Add(Me.chi_edu_fsno_text3)
+        Me.chi_edu3.Controls.Add(Me.chi_edu_school_val_panel3)
+        Me.chi_edu3.Controls.Add(Me.chi_edu_school_type_panel3)
+        Me.chi_edu3.Controls.Add(Me.chi_edu_all_val_panel3)
+        Me.chi_edu3.Dock = System.Windows.Forms.DockStyle.Top
+        Me.chi_edu3.Location = New System.Drawing.Point(6, 294)
+        Me.chi_edu3.Name = "chi_edu3"
+        Me.chi_edu3.Size = New System.Drawing.Size(951, 124)
+        Me.chi_edu3.TabIndex = 5
+        '
+        'chi_edu_grade_label3
+        '
+        Me.chi_edu_grade_label3.AutoSize = True
+        Me.chi_edu_grade_label3.Location = New System.Drawing.Point(413, 8)
+        Me.chi_edu_grade_label3.Name = "chi_edu_grade_label3"
+        Me.chi_edu_grade_label3.Size = New System.Drawing.Size(30, 12)
+        Me.chi_edu_grade_label3.TabIndex = 0
+        Me.chi_edu_grade_label3.Text = "年生"
+        '
+        'chi_edu_year_label3
+        '
+        Me.chi_edu_year_label3.AutoSize = True
+        Me.chi_edu_year_label3.Location = New System.Drawing.Point(351, 8)
+        Me.chi_edu_year_label3.Name = "chi_edu_year_label3"
+        Me.chi_edu_year_label3.Size = New System.Drawing.Size(30, 12)
+        Me.chi_edu_year_label3.TabIndex = 1
+        Me.chi_edu_year_label3.Text = "学年"
+        '
+        'chi_edu_year_text3
+        '
+        Me.chi_edu_year_text3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Child_edu_tbl3BindingSource, "sch_status_grade", True))
+        Me.chi_edu_year_text3.Location = New System.Drawing.Point(387, 8)
+        Me.chi_edu_year_text3.Name = "chi_edu_year_text3"
+        Me.chi_edu_year_text3.Size = New System.Drawing.Size(20, 12)
+        Me.chi_edu_year_text3.TabIndex = 2
+        '
+        'chi_edu_status_label3
+        '
+        Me.chi_edu_status_label3.AutoSize = True
+        Me.chi_edu_status_label3.Location = New System.Drawing.Point(229, 8)
+        Me.chi_edu_status_label3.Name = "chi_edu_status_label3"
+        Me.chi_edu_status_label3.Size = New System.Drawing.Size(50, 12)
+        Me.chi_edu_status_label3.TabIndex = 3
+        Me.chi_edu_status_label3.Text = "就学状況"
+        '
+        'chi_edu_status_combo3
+        '
+        Me.chi_edu_status_combo3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Child_edu_tbl3BindingSource, "sch_status_mno", True))
+        Me.chi_edu_status_combo3.Location = New System.Drawing.Point(285, 8)
+        Me.chi_edu_status_combo3.Name = "chi_edu_status_combo3"
+        Me.chi_edu_status_combo3.Size = New System.Drawing.Size(60, 12)
+        Me.chi_edu_status_combo3.TabIndex = 4
+        '
+        'chi_edu_fs_age_label3
+        '
+        Me.chi_edu_fs_age_label3.AutoSize = True
+        Me.chi_edu_fs_age_label3.Location = New System.Drawing.Point(183, 8)
+        Me.chi_edu_fs_age_label3.Name = "chi_edu_fs_age_label3"
+        Me.chi_edu_fs_age_label3.Size = New System.Drawing.Size(40, 12)
+        Me.chi_edu_fs_age_label3.TabIndex = 5
+        '
+        'chi_edu_age_label3
+        '
+        Me.chi_edu_age_label3.AutoSize = True
+        Me.chi_edu_age_label3.Location = New System.Drawing.Point(147, 8)
+        Me.chi_edu_age_label3.Name = "chi_edu_age_label3"
+        Me.chi_edu_age_label3.Size = New System.Drawing.Size(30, 12)
+        Me.chi_edu_age_label3.TabIndex = 6
+        Me.chi_edu_age_label3.Text = "年齢"
+        '
+        'chi_edu_fsno_label3
+        '
+        Me.chi_edu_fsno_label3.AutoSize = True
+        Me.chi_edu_fsno_label3.Location = New System.Drawing.Point(5, 8)
+        Me.chi_edu_fsno_label3.Name = "chi_edu_fsno_label3"
+        Me.chi_edu_fsno_label3.Size = New System.Drawing.Size(40, 12)
+        Me.chi_edu_fsno_label3.TabIndex = 7
+        Me.chi_edu_fsno_label3.Text = "お子様"
+        '
+        'chi_edu_fsno_text3
+        '
+        Me.chi_edu_fsno_text3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Child_edu_tbl3BindingSource, "child_edu_fs_no", True))
+        Me.chi_edu_fsno_text3.Location = New System.Drawing.Point(51, 8)
+        Me.chi_edu_fsno_text3.Name = "chi_edu_fsno_text3"
+        Me.chi_edu_fsno_text3.Size = New System.Drawing.Size(90, 12)
+        Me.chi_edu_fsno_text3.TabIndex = 8
+        '
+        'chi_edu_school_val_panel3
+        '
+        Me.chi_edu_school_val_panel3.Controls.Add(Me.chi_edu_kind_school_val3)
+        Me.chi_edu_school_val_panel3.Controls.Add(Me.chi_edu_colleges_val_label3)
+        Me.chi_edu_school_val_panel3.Controls.Add(Me.chi_edu_college_val_det_btn3)
+        Me.chi_edu_school_val_panel3.Controls.Add(Me.chi_edu_college_val_label3)
+        Me.chi_edu_school_val_panel3.Controls.Add(Me.chi_edu_high_val_det_btn3)
+        Me.chi_edu_school_val_panel3.Controls.Add(Me.chi_edu_high_val_label3)
+        Me.chi_edu_school_val_panel3.Controls.Add(Me.chi_edu_mid_val_det_btn3)
+        Me.chi_edu_school_val_panel3.Controls.Add(Me.chi_edu_mid_val_label3)
+        Me.chi_edu_school_val_panel3.Controls.Add(Me.chi_edu_ele_val_det_btn3)
+        Me.chi_edu_school_val_panel3.Controls.Add(Me.chi_edu_ele_val_label3)
+        Me.chi_edu_school_val_panel3.Controls.Add(Me.chi_edu_kind_val_det_btn3)
+        Me.chi_edu_school_val_panel3.Controls.Add(Me.chi_edu_kind_val_label3)
+        Me.chi_edu_school_val_panel3.Controls.Add(Me.chi_edu_school_val_label3)
+        Me.chi_edu_school_val_panel3.Controls.Add(Me.chi_edu_high_school_val3)
+        Me.chi_edu_school_val_panel3.Controls.Add(Me.chi_edu_college_school_val3)
+        Me.chi_edu_school_val_panel3.Controls.Add(Me.chi_edu_ele_school_val3)
+        Me.chi_edu_school_val_panel3.Controls.Add(Me.chi_edu_mid_school_val3)
+        Me.chi_edu_school_val_panel3.Controls.Add(Me.chi_edu_school_test_val_btn3)
+        Me.chi_edu_school_val_panel3.Location = New System.Drawing.Point(3, 74)
+        Me.chi_edu_school_val_panel3.Name = "chi_edu_school_val_panel3"
+        Me.chi_edu_school_val_panel3.Size = New System.Drawing.Size(845, 46)
+        Me.chi_edu_school_val_panel3.TabIndex = 9
+        '
+        'chi_edu_kind_school_val3
+        '
+        Me.chi_edu_kind_school_val3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Child_edu_tbl3BindingSource, "kind_school_val", True))
+        Me.chi_edu_kind_school_val3.Location = New System.Drawing.Point(70, 19)
+        Me.chi_edu_kind_school_val3.Name = "chi_edu_kind_school_val3"
+        Me.chi_edu_kind_school_val3.Size = New System.Drawing.Size(58, 19)
+        Me.chi_edu_kind_school_val3.TabIndex = 0
+        '
+        'chi_edu_colleges_val_label3
+        '
+        Me.chi_edu_colleges_val_label3.AutoSize = True
+        Me.chi_edu_colleges_val_label3.Location = New System.Drawing.Point(620, 3)
+        Me.chi_edu_colleges_val_label3.Name = "chi_edu_colleges_val_label3"
+        Me.chi_edu_colleges_val_label3.Size = New System.Drawing.Size(100, 12)
+        Me.chi_edu_colleges_val_label3.TabIndex = 1
+        Me.chi_edu_colleges_val_label3.Text = "大学等"
+        '
+        'chi_edu_college_val_det_btn3
+        '
+        Me.chi_edu_college_val_det_btn3.Location = New System.Drawing.Point(570, 18)
+        Me.chi_edu_college_val_det_btn3.Name = "chi_edu_college_val_det_btn3"
+        Me.chi_edu_college_val_det_btn3.Size = New System.Drawing.Size(40, 21)
+        Me.chi_edu_college_val_det_btn3.TabIndex = 2
+        Me.chi_edu_college_val_det_btn3.Text = "詳細"
+        Me.chi_edu_college_val_det_btn3.UseVisualStyleBackColor = True
+        '
+        'chi_edu_college_val_label3
+        '
+        Me.chi_edu_college_val_label3.AutoSize = True
+        Me.chi_edu_college_val_label3.Location = New System.Drawing.Point(510, 3)
+        Me.chi_edu_college_val_label3.Name = "chi_edu_college_val_label3"
+        Me.chi_edu_college_val_label3.Size = New System.Drawing.Size(100, 12)
+        Me.chi_edu_college_val_label3.TabIndex = 3
+        Me.chi_edu_college_val_label3.Text = "大学"
+        '
+        'chi_edu_high_val_det_btn3
+        '
+        Me.chi_edu_high_val_det_btn3.Location = New System.Drawing.Point(460, 18)
+        Me.chi_edu_high_val_det_btn3.Name = "chi_edu_high_val_det_btn3"
+        Me.chi_edu_high_val_det_btn3.Size = New System.Drawing.Size(40, 21)
+        Me.chi_edu_high_val_det_btn3.TabIndex = 4
+        Me.chi_edu_high_val_det_btn3.Text = "詳細"
+        Me.chi_edu_high_val_det_btn3.UseVisualStyleBackColor = True
+        '
+        'chi_edu_high_val_label3
+        '
+        Me.chi_edu_high_val_label3.AutoSize = True
+        Me.chi_edu_high_val_label3.Location = New System.Drawing.Point(400, 3)
+        Me.chi_edu_high_val_label3.Name = "chi_edu_high_val_label3"
+        Me.chi_edu_high_val_label3.Size = New System.Drawing.Size(100, 12)
+        Me.chi_edu_high_val_label3.TabIndex = 5
+        Me.chi_edu_high_val_label3.Text = "高校"
+        '
+        'chi_edu_mid_val_det_btn3
+        '
+        Me.chi_edu_mid_val_det_btn3.Location = New System.Drawing.Point(350, 18)
+        Me.chi_edu_mid_val_det_btn3.Name = "chi_edu_mid_val_det_btn3"
+        Me.chi_edu_mid_val_det_btn3.Size = New System.Drawing.Size(40, 21)
+        Me.chi_edu_mid_val_det_btn3.TabIndex = 6
+        Me.chi_edu_mid_val_det_btn3.Text = "詳細"
+        Me.chi_edu_mid_val_det_btn3.UseVisualStyleBackColor = True
+        '
+        'chi_edu_mid_val_label3
+        '
+        Me.chi_edu_mid_val_label3.AutoSize = True
+        Me.chi_edu_mid_val_label3.Location = New System.Drawing.Point(290, 3)
+        Me.chi_edu_mid_val_label3.Name = "chi_edu_mid_val_label3"
+        Me.chi_edu_mid_val_label3.Size = New System.Drawing.Size(100, 12)
+        Me.chi_edu_mid_val_label3.TabIndex = 7
+        Me.chi_edu_mid_val_label3.Text = "中学校"
+        '
+        'chi_edu_ele_val_det_btn3
+        '
+        Me.chi_edu_ele_val_det_btn3.Location = New System.Drawing.Point(240, 18)
+        Me.chi_edu_ele_val_det_btn3.Name = "chi_edu_ele_val_det_btn3"
+        Me.chi_edu_ele_val_det_btn3.Size = New System.Drawing.Size(40, 21)
+        Me.chi_edu_ele_val_det_btn3.TabIndex = 8
+        Me.chi_edu_ele_val_det_btn3.Text = "詳細"
+        Me.chi_edu_ele_val_det_btn3.UseVisualStyleBackColor = True
+        '
+        'chi_edu_ele_val_label3
+        '
+        Me.chi_edu_ele_val_label3.AutoSize = True
+        Me.chi_edu_ele_val_label3.Location = New System.Drawing.Point(180, 3)
+        Me.chi_edu_ele_val_label3.Name = "chi_edu_ele_val_label3"
+        Me.chi_edu_ele_val_label3.Size = New System.Drawing.Size(100, 12)
+        Me.chi_edu_ele_val_label3.TabIndex = 9
+        Me.chi_edu_ele_val_label3.Text = "小学校"
+        '
+        'chi_edu_kind_val_det_btn3
+        '
+        Me.chi_edu_kind_val_det_btn3.Location = New System.Drawing.Point(130, 18)
+        Me.chi_edu_kind_val_det_btn3.Name = "chi_edu_kind_val_det_btn3"
+        Me.chi_edu_kind_val_det_btn3.Size = New System.Drawing.Size(40, 21)
+        Me.chi_edu_kind_val_det_btn3.TabIndex = 10
+        Me.chi_edu_kind_val_det_btn3.Text = "詳細"
+        Me.chi_edu_kind_val_det_btn3.UseVisualStyleBackColor = True
+        '
+        'chi_edu_kind_val_label3
+        '
+        Me.chi_edu_kind_val_label3.AutoSize = True
+        Me.chi_edu_kind_val_label3.Location = New System.Drawing.Point(70, 3)
+        Me.chi_edu_kind_val_label3.Name = "chi_edu_kind_val_label3"
+        Me.chi_edu_kind_val_label3.Size = New System.Drawing.Size(100, 12)
+        Me.chi_edu_kind_val_label3.TabIndex = 11
+        Me.chi_edu_kind_val_label3.Text = "幼稚園"
+        '
+        'chi_edu_school_val_label3
+        '
+        Me.chi_edu_school_val_label3.AutoSize = True
+        Me.chi_edu_school_val_label3.Location = New System.Drawing.Point(5, 24)
+        Me.chi_edu_school_val_label3.Name = "chi_edu_school_val_label3"
+        Me.chi_edu_school_val_label3.Size = New System.Drawing.Size(60, 12)
+        Me.chi_edu_school_val_label3.TabIndex = 12
+        Me.chi_edu_school_val_label3.Text = "教育費"
+        '
+        'chi_edu_high_school_val3
+        '
+        Me.chi_edu_high_school_val3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Child_edu_tbl3BindingSource, "high_school_val", True))
+        Me.chi_edu_high_school_val3.Location = New System.Drawing.Point(400, 19)
+        Me.chi_edu_high_school_val3.Name = "chi_edu_high_school_val3"
+        Me.chi_edu_high_school_val3.Size = New System.Drawing.Size(58, 19)
+        Me.chi_edu_high_school_val3.TabIndex = 13
+        '
+        'chi_edu_college_school_val3
+        '
+        Me.chi_edu_college_school_val3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Child_edu_tbl3BindingSource, "univ_school_val", True))
+        Me.chi_edu_college_school_val3.Location = New System.Drawing.Point(510, 19)
+        Me.chi_edu_college_school_val3.Name = "chi_edu_college_school_val3"
+        Me.chi_edu_college_school_val3.Size = New System.Drawing.Size(58, 19)
+        Me.chi_edu_college_school_val3.TabIndex = 14
+        '
+        'chi_edu_ele_school_val3
+        '
+        Me.chi_edu_ele_school_val3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Child_edu_tbl3BindingSource, "ele_school_val", True))
+        Me.chi_edu_ele_school_val3.Location = New System.Drawing.Point(180, 19)
+        Me.chi_edu_ele_school_val3.Name = "chi_edu_ele_school_val3"
+        Me.chi_edu_ele_school_val3.Size = New System.Drawing.Size(58, 19)
+        Me.chi_edu_ele_school_val3.TabIndex = 15
+        '
+        'chi_edu_mid_school_val3
+        '
+        Me.chi_edu_mid_school_val3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Child_edu_tbl3BindingSource, "mid_school_val", True))
+        Me.chi_edu_mid_school_val3.Location = New System.Drawing.Point(290, 19)
+        Me.chi_edu_mid_school_val3.Name = "chi_edu_mid_school_val3"
+        Me.chi_edu_mid_school_val3.Size = New System.Drawing.Size(58, 19)
+        Me.chi_edu_mid_school_val3.TabIndex = 16
+        '
+        'chi_edu_school_test_val_btn3
+        '
+        Me.chi_edu_school_test_val_btn3.Location = New System.Drawing.Point(620, 17)
+        Me.chi_edu_school_test_val_btn3.Name = "chi_edu_school_test_val_btn3"
+        Me.chi_edu_school_test_val_btn3.Size = New System.Drawing.Size(100, 23)
+        Me.chi_edu_school_test_val_btn3.TabIndex = 17
+        Me.chi_edu_school_test_val_btn3.Text = "教育費参考資料"
+        Me.chi_edu_school_test_val_btn3.UseVisualStyleBackColor = True
+        '
+        'chi_edu_school_type_panel3
+        '
+        Me.chi_edu_school_type_panel3.Controls.Add(Me.chi_edu_area_mno3)
+        Me.chi_edu_school_type_panel3.Controls.Add(Me.chi_edu_area_label3)
+        Me.chi_edu_school_type_panel3.Controls.Add(Me.chi_edu_study_mno3)
+        Me.chi_edu_school_type_panel3.Controls.Add(Me.chi_edu_colleges_label3)
+        Me.chi_edu_school_type_panel3.Controls.Add(Me.chi_edu_college_mno3)
+        Me.chi_edu_school_type_panel3.Controls.Add(Me.chi_edu_high_school_mno3)
+        Me.chi_edu_school_type_panel3.Controls.Add(Me.chi_edu_mid_school_mno3)
+        Me.chi_edu_school_type_panel3.Controls.Add(Me.chi_edu_ele_school_mno3)
+        Me.chi_edu_school_type_panel3.Controls.Add(Me.chi_edu_kind_school_mno3)
+        Me.chi_edu_school_type_panel3.Controls.Add(Me.chi_edu_school_type_label3)
+        Me.chi_edu_school_type_panel3.Controls.Add(Me.chi_edu_college_label3)
+        Me.chi_edu_school_type_panel3.Controls.Add(Me.chi_edu_high_school_label3)
+        Me.chi_edu_school_type_panel3.Controls.Add(Me.chi_edu_mid_school_label3)
+        Me.chi_edu_school_type_panel3.Controls.Add(Me.chi_edu_ele_school_label3)
+        Me.chi_edu_school_type_panel3.Controls.Add(Me.chi_edu_kind_school_label3)
+        Me.chi_edu_school_type_panel3.Location = New System.Drawing.Point(3, 26)
+        Me.chi_edu_school_type_panel3.Name = "chi_edu_school_type_panel3"
+        Me.chi_edu_school_type_panel3.Size = New System.Drawing.Size(941, 46)
+        Me.chi_edu_school_type_panel3.TabIndex = 10
+        '
+        'chi_edu_area_mno3
+        '
+        Me.chi_edu_area_mno3.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Child_edu_tbl3BindingSource, "area_mno", True))
+        Me.chi_edu_area_mno3.DataSource = Me.Areamst2BindingSource
+        Me.chi_edu_area_mno3.DisplayMember = "area_name"
+        Me.chi_edu_area_mno3.FormattingEnabled = True
+        Me.chi_edu_area_mno3.Location = New System.Drawing.Point(730, 19)
+        Me.chi_edu_area_mno3.Name = "chi_edu_area_mno3"
+        Me.chi_edu_area_mno3.Size = New System.Drawing.Size(100, 20)
+        Me.chi_edu_area_mno3.TabIndex = 0
+        Me.chi_edu_area_mno3.ValueMember = "area_name"
+        '
+        'chi_edu_area_label3
+        '
+        Me.chi_edu_area_label3.AutoSize = True
+        Me.chi_edu_area_label3.Location = New System.Drawing.Point(730, 3)
+        Me.chi_edu_area_label3.Name = "chi_edu_area_label3"
+        Me.chi_edu_area_label3.Size = New System.Drawing.Size(100, 12)
+        Me.chi_edu_area_label3.TabIndex = 1
+        Me.chi_edu_area_label3.Text = "住まい"
+        '
+        'chi_edu_study_mno3
+        '
+        Me.chi_edu_study_mno3.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Child_edu_tbl3BindingSource, "study_mno", True))
+        Me.chi_edu_study_mno3.DataSource = Me.Studymst2BindingSource
+        Me.chi_edu_study_mno3.DisplayMember = "study_name"
+        Me.chi_edu_study_mno3.FormattingEnabled = True
+        Me.chi_edu_study_mno3.Location = New System.Drawing.Point(620, 19)
+        Me.chi_edu_study_mno3.Name = "chi_edu_study_mno3"
+        Me.chi_edu_study_mno3.Size = New System.Drawing.Size(100, 20)
+        Me.chi_edu_study_mno3.TabIndex = 2
+        Me.chi_edu_study_mno3.ValueMember = "study_name"
+        '
+        'chi_edu_colleges_label3
+        '
+        Me.chi_edu_colleges_label3.AutoSize = True
+        Me.chi_edu_colleges_label3.Location = New System.Drawing.Point(620, 3)
+        Me.chi_edu_colleges_label3.Name = "chi_edu_colleges_label3"
+        Me.chi_edu_colleges_label3.Size = New System.Drawing.Size(100, 12)
+        Me.chi_edu_colleges_label3.TabIndex = 3
+        Me.chi_edu_colleges_label3.Text = "学部"
+        '
+        'chi_edu_college_mno3
+        '
+        Me.chi_edu_college_mno3.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Child_edu_tbl3BindingSource, "collenge_mno", True))
+        Me.chi_edu_college_mno3.DataSource = Me.Collengemst2BindingSource
+        Me.chi_edu_college_mno3.DisplayMember = "collenge_name"
+        Me.chi_edu_college_mno3.FormattingEnabled = True
+        Me.chi_edu_college_mno3.Location = New System.Drawing.Point(510, 19)
+        Me.chi_edu_college_mno3.Name = "chi_edu_college_mno3"
+        Me.chi_edu_college_mno3.Size = New System.Drawing.Size(100, 20)
+        Me.chi_edu_college_mno3.TabIndex = 4
+        Me.chi_edu_college_mno3.ValueMember = "collenge_name"
+        '
+        'chi_edu_high_school_mno3
+        '
+        Me.chi_edu_high_school_mno3.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Child_edu_tbl3BindingSource, "high_school_mno", True))
+        Me.chi_edu_high_school_mno3.DataSource = Me.Schoolmst2BindingSource1
+        Me.chi_edu_high_school_mno3.DisplayMember = "school_name"
+        Me.chi_edu_high_school_mno3.FormattingEnabled = True
+        Me.chi_edu_high_school_mno3.Location = New System.Drawing.Point(400, 19)
+        Me.chi_edu_high_school_mno3.Name = "chi_edu_high_school_mno3"
+        Me.chi_edu_high_school_mno3.Size = New System.Drawing.Size(100, 20)
+        Me.chi_edu_high_school_mno3.TabIndex = 5
+        Me.chi_edu_high_school_mno3.ValueMember = "school_name"
+        '
+        'chi_edu_mid_school_mno3
+        '
+        Me.chi_edu_mid_school_mno3.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Child_edu_tbl3BindingSource, "mid_school_mno", True))
+        Me.chi_edu_mid_school_mno3.DataSource = Me.Schoolmst12BindingSource
+        Me.chi_edu_mid_school_mno3.DisplayMember = "school_name"
+        Me.chi_edu_mid_school_mno3.FormattingEnabled = True
+        Me.chi_edu_mid_school_mno3.Location = New System.Drawing.Point(290, 19)
+        Me.chi_edu_mid_school_mno3.Name = "chi_edu_mid_school_mno3"
+        Me.chi_edu_mid_school_mno3.Size = New System.Drawing.Size(100, 20)
+        Me.chi_edu_mid_school_mno3.TabIndex = 6
+        Me.chi_edu_mid_school_mno3.ValueMember = "school_name"
+        '
+        'chi_edu_ele_school_mno3
+        '
+        Me.chi_edu_ele_school_mno3.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Child_edu_tbl3BindingSource, "ele_school_mno", True))
+        Me.chi_edu_ele_school_mno3.DataSource = Me.Schoolmst22BindingSource
+        Me.chi_edu_ele_school_mno3.DisplayMember = "school_name"
+        Me.chi_edu_ele_school_mno3.FormattingEnabled = True
+        Me.chi_edu_ele_school_mno3.Location = New System.Drawing.Point(180, 19)
+        Me.chi_edu_ele_school_mno3.Name = "chi_edu_ele_school_mno3"
+        Me.chi_edu_ele_school_mno3.Size = New System.Drawing.Size(100, 20)
+        Me.chi_edu_ele_school_mno3.TabIndex = 7
+        Me.chi_edu_ele_school_mno3.ValueMember = "school_name"
+        '
+        'chi_edu_kind_school_mno3
+        '
+        Me.chi_edu_kind_school_mno3.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Child_edu_tbl3BindingSource, "kind_school_mno", True))
+        Me.chi_edu_kind_school_mno3.DataSource = Me.Schoolmst32BindingSource
+        Me.chi_edu_kind_school_mno3.DisplayMember = "school_name"
+        Me.chi_edu_kind_school_mno3.FormattingEnabled = True
+        Me.chi_edu_kind_school_mno3.Location = New System.Drawing.Point(70, 19)
+        Me.chi_edu_kind_school_mno3.Name = "chi_edu_kind_school_mno3"
+        Me.chi_edu_kind_school_mno3.Size = New System.Drawing.Size(100, 20)
+        Me.chi_edu_kind_school_mno3.TabIndex = 8
+        Me.chi_edu_kind_school_mno3.ValueMember = "school_name"
+        '
+        'chi_edu_school_type_label3
+        '
+        Me.chi_edu_school_type_label3.AutoSize = True
+        Me.chi_edu_school_type_label3.Location = New System.Drawing.Point(5, 24)
+        Me.chi_edu_school_type_label3.Name = "chi_edu_school_type_label3"
+        Me.chi_edu_school_type_label3.Size = New System.Drawing.Size(60, 12)
+        Me.chi_edu_school_type_label3.TabIndex = 9
+        Me.chi_edu_school_type_label3.Text = "学校種別"
+        '
+        'chi_edu_college_label3
+        '
+        Me.chi_edu_college_label3.AutoSize = True
+        Me.chi_edu_college_label3.Location = New System.Drawing.Point(510, 3)
+        Me.chi_edu_college_label3.Name = "chi_edu_college_label3"
+        Me.chi_edu_college_label3.Size = New System.Drawing.Size(100, 12)
+        Me.chi_edu_college_label3.TabIndex = 10
+        Me.chi_edu_college_label3.Text = "大学"
+        '
+        'chi_edu_high_school_label3
+        '
+        Me.chi_edu_high_school_label3.AutoSize = True
+        Me.chi_edu_high_school_label3.Location = New System.Drawing.Point(400, 3)
+        Me.chi_edu_high_school_label3.Name = "chi_edu_high_school_label3"
+        Me.chi_edu_high_school_label3.Size = New System.Drawing.Size(100, 12)
+        Me.chi_edu_high_school_label3.TabIndex = 11
+        Me.chi_edu_high_school_label3.Text = "高校"
+        '
+        'chi_edu_mid_school_label3
+        '
+        Me.chi_edu_mid_school_label3.AutoSize = True
+        Me.chi_edu_mid_school_label3.Location = New System.Drawing.Point(290, 3)
+        Me.chi_edu_mid_school_label3.Name = "chi_edu_mid_school_label3"
+        Me.chi_edu_mid_school_label3.Size = New System.Drawing.Size(100, 12)
+        Me.chi_edu_mid_school_label3.TabIndex = 12
+        Me.chi_edu_mid_school_label3.Text = "中学校"
+        '
+        'chi_edu_ele_school_label3
+        '
+        Me.chi_edu_ele_school_label3.AutoSize = True
+        Me.chi_edu_ele_school_label3.Location = New System.Drawing.Point(180, 3)
+        Me.chi_edu_ele_school_label3.Name = "chi_edu_ele_school_label3"
+        Me.chi_edu_ele_school_label3.Size = New System.Drawing.Size(100, 12)
+        Me.chi_edu_ele_school_label3.TabIndex = 13
+        Me.chi_edu_ele_school_label3.Text = "小学校"
+        '
+        'chi_edu_kind_school_label3
+        '
+        Me.chi_edu_kind_school_label3.AutoSize = True
+        Me.chi_edu_kind_school_label3.Location = New System.Drawing.Point(70, 3)
+        Me.chi_edu_kind_school_label3.Name = "chi_edu_kind_school_label3"
+        Me.chi_edu_kind_school_label3.Size = New System.Drawing.Size(100, 12)
+        Me.chi_edu_kind_school_label3.TabIndex = 14
+        Me.chi_edu_kind_school_label3.Text = "幼稚園"
+        '
+        'chi_edu_all_val_panel3
+        '
+        Me.chi_edu_all_val_panel3.Controls.Add(Me.chi_edu_all_vals_label3)
+        Me.chi_edu_all_val_panel3.Controls.Add(Me.chi_edu_all_val_label3)
+        Me.chi_edu_all_val_panel3.Controls.Add(Me.chi_edu_all_upval_label3)
+        Me.chi_edu_all_val_panel3.Location = New System.Drawing.Point(851, 74)
+        Me.chi_edu_all_val_panel3.Name = "chi_edu_all_val_panel3"
+        Me.chi_edu_all_val_panel3.Size = New System.Drawing.Size(91, 46)
+        Me.chi_edu_all_val_panel3.TabIndex = 11
+        '
+        'chi_edu_all_vals_label3
+        '
+        Me.chi_edu_all_vals_label3.AutoSize = True
+        Me.chi_edu_all_vals_label3.Location = New System.Drawing.Point(3, 3)
+        Me.chi_edu_all_vals_label3.Name = "chi_edu_all_vals_label3"
+        Me.chi_edu_all_vals_label3.Size = New System.Drawing.Size(60, 12)
+        Me.chi_edu_all_vals_label3.TabIndex = 0
+        Me.chi_edu_all_vals_label3.Text = "合計金額"
+        '
+        'chi_edu_all_val_label3
+        '
+        Me.chi_edu_all_val_label3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Child_edu_tbl3BindingSource, "all_val", True))
+        Me.chi_edu_all_val_label3.Location = New System.Drawing.Point(3, 17)
+        Me.chi_edu_all_val_label3.Name = "chi_edu_all_val_label3"
+        Me.chi_edu_all_val_label3.Size = New System.Drawing.Size(80, 12)
+        Me.chi_edu_all_val_label3.TabIndex = 1
+        '
+        'chi_edu_all_upval_label3
+        '
+        Me.chi_edu_all_upval_label3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Child_edu_tbl3BindingSource, "upall_val", True))
+        Me.chi_edu_all_upval_label3.Location = New System.Drawing.Point(3, 30)
+        Me.chi_edu_all_upval_label3.Name = "chi_edu_all_upval_label3"
+        Me.chi_edu_all_upval_label3.Size = New System.Drawing.Size(80, 12)
+        Me.chi_edu_all_upval_label3.TabIndex = 2
         '
         'chi_edu4
         '
@@ -4374,6 +4386,7 @@ Partial Class Form1
         Me.chi_edu4.Controls.Add(Me.chi_edu_school_val_panel4)
         Me.chi_edu4.Controls.Add(Me.chi_edu_school_type_panel4)
         Me.chi_edu4.Controls.Add(Me.chi_edu_all_val_panel4)
+        Me.chi_edu4.Dock = System.Windows.Forms.DockStyle.Top
         Me.chi_edu4.Location = New System.Drawing.Point(6, 422)
         Me.chi_edu4.Name = "chi_edu4"
         Me.chi_edu4.Size = New System.Drawing.Size(951, 124)
@@ -4474,7 +4487,6 @@ Partial Class Form1
         Me.chi_edu_school_val_panel4.Controls.Add(Me.chi_edu_kind_val_label4)
         Me.chi_edu_school_val_panel4.Controls.Add(Me.chi_edu_school_val_label4)
         Me.chi_edu_school_val_panel4.Controls.Add(Me.chi_edu_ele_school_val4)
-        Me.chi_edu_school_val_panel4.Controls.Add(Me.chi_edu_all_val_label4)
         Me.chi_edu_school_val_panel4.Controls.Add(Me.chi_edu_mid_school_val4)
         Me.chi_edu_school_val_panel4.Controls.Add(Me.chi_edu_school_test_val_btn4)
         Me.chi_edu_school_val_panel4.Location = New System.Drawing.Point(3, 74)
@@ -4622,28 +4634,20 @@ Partial Class Form1
         Me.chi_edu_ele_school_val4.Size = New System.Drawing.Size(58, 19)
         Me.chi_edu_ele_school_val4.TabIndex = 15
         '
-        'chi_edu_all_val_label4
-        '
-        Me.chi_edu_all_val_label4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Child_edu_tbl4BindingSource, "all_val", True))
-        Me.chi_edu_all_val_label4.Location = New System.Drawing.Point(3, 17)
-        Me.chi_edu_all_val_label4.Name = "chi_edu_all_val_label4"
-        Me.chi_edu_all_val_label4.Size = New System.Drawing.Size(80, 12)
-        Me.chi_edu_all_val_label4.TabIndex = 16
-        '
         'chi_edu_mid_school_val4
         '
         Me.chi_edu_mid_school_val4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Child_edu_tbl4BindingSource, "mid_school_val", True))
         Me.chi_edu_mid_school_val4.Location = New System.Drawing.Point(290, 19)
         Me.chi_edu_mid_school_val4.Name = "chi_edu_mid_school_val4"
         Me.chi_edu_mid_school_val4.Size = New System.Drawing.Size(58, 19)
-        Me.chi_edu_mid_school_val4.TabIndex = 17
+        Me.chi_edu_mid_school_val4.TabIndex = 16
         '
         'chi_edu_school_test_val_btn4
         '
         Me.chi_edu_school_test_val_btn4.Location = New System.Drawing.Point(620, 17)
         Me.chi_edu_school_test_val_btn4.Name = "chi_edu_school_test_val_btn4"
         Me.chi_edu_school_test_val_btn4.Size = New System.Drawing.Size(100, 23)
-        Me.chi_edu_school_test_val_btn4.TabIndex = 18
+        Me.chi_edu_school_test_val_btn4.TabIndex = 17
         Me.chi_edu_school_test_val_btn4.Text = "教育費参考資料"
         Me.chi_edu_school_test_val_btn4.UseVisualStyleBackColor = True
         '
@@ -4828,6 +4832,7 @@ Partial Class Form1
         'chi_edu_all_val_panel4
         '
         Me.chi_edu_all_val_panel4.Controls.Add(Me.chi_edu_all_vals_label4)
+        Me.chi_edu_all_val_panel4.Controls.Add(Me.chi_edu_all_val_label4)
         Me.chi_edu_all_val_panel4.Controls.Add(Me.chi_edu_all_upval_label4)
         Me.chi_edu_all_val_panel4.Location = New System.Drawing.Point(851, 74)
         Me.chi_edu_all_val_panel4.Name = "chi_edu_all_val_panel4"
@@ -4843,13 +4848,21 @@ Partial Class Form1
         Me.chi_edu_all_vals_label4.TabIndex = 0
         Me.chi_edu_all_vals_label4.Text = "合計金額"
         '
+        'chi_edu_all_val_label4
+        '
+        Me.chi_edu_all_val_label4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Child_edu_tbl4BindingSource, "all_val", True))
+        Me.chi_edu_all_val_label4.Location = New System.Drawing.Point(3, 17)
+        Me.chi_edu_all_val_label4.Name = "chi_edu_all_val_label4"
+        Me.chi_edu_all_val_label4.Size = New System.Drawing.Size(80, 12)
+        Me.chi_edu_all_val_label4.TabIndex = 1
+        '
         'chi_edu_all_upval_label4
         '
         Me.chi_edu_all_upval_label4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Child_edu_tbl4BindingSource, "upall_val", True))
         Me.chi_edu_all_upval_label4.Location = New System.Drawing.Point(3, 30)
         Me.chi_edu_all_upval_label4.Name = "chi_edu_all_upval_label4"
         Me.chi_edu_all_upval_label4.Size = New System.Drawing.Size(80, 12)
-        Me.chi_edu_all_upval_label4.TabIndex = 1
+        Me.chi_edu_all_upval_label4.TabIndex = 2
         '
         'chi_edu5
         '
@@ -4865,6 +4878,7 @@ Partial Class Form1
         Me.chi_edu5.Controls.Add(Me.chi_edu_school_val_panel5)
         Me.chi_edu5.Controls.Add(Me.chi_edu_school_type_panel5)
         Me.chi_edu5.Controls.Add(Me.chi_edu_all_val_panel5)
+        Me.chi_edu5.Dock = System.Windows.Forms.DockStyle.Top
         Me.chi_edu5.Location = New System.Drawing.Point(6, 550)
         Me.chi_edu5.Name = "chi_edu5"
         Me.chi_edu5.Size = New System.Drawing.Size(951, 124)
@@ -4965,7 +4979,6 @@ Partial Class Form1
         Me.chi_edu_school_val_panel5.Controls.Add(Me.chi_edu_kind_val_det_btn5)
         Me.chi_edu_school_val_panel5.Controls.Add(Me.chi_edu_kind_val_label5)
         Me.chi_edu_school_val_panel5.Controls.Add(Me.chi_edu_school_val_label5)
-        Me.chi_edu_school_val_panel5.Controls.Add(Me.chi_edu_all_val_label5)
         Me.chi_edu_school_val_panel5.Controls.Add(Me.chi_edu_ele_school_val5)
         Me.chi_edu_school_val_panel5.Controls.Add(Me.chi_edu_school_test_val_btn5)
         Me.chi_edu_school_val_panel5.Location = New System.Drawing.Point(3, 74)
@@ -5113,28 +5126,20 @@ Partial Class Form1
         Me.chi_edu_school_val_label5.TabIndex = 15
         Me.chi_edu_school_val_label5.Text = "教育費"
         '
-        'chi_edu_all_val_label5
-        '
-        Me.chi_edu_all_val_label5.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Child_edu_tbl5BindingSource, "all_val", True))
-        Me.chi_edu_all_val_label5.Location = New System.Drawing.Point(3, 17)
-        Me.chi_edu_all_val_label5.Name = "chi_edu_all_val_label5"
-        Me.chi_edu_all_val_label5.Size = New System.Drawing.Size(80, 12)
-        Me.chi_edu_all_val_label5.TabIndex = 16
-        '
         'chi_edu_ele_school_val5
         '
         Me.chi_edu_ele_school_val5.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Child_edu_tbl5BindingSource, "ele_school_val", True))
         Me.chi_edu_ele_school_val5.Location = New System.Drawing.Point(180, 19)
         Me.chi_edu_ele_school_val5.Name = "chi_edu_ele_school_val5"
         Me.chi_edu_ele_school_val5.Size = New System.Drawing.Size(58, 19)
-        Me.chi_edu_ele_school_val5.TabIndex = 17
+        Me.chi_edu_ele_school_val5.TabIndex = 16
         '
         'chi_edu_school_test_val_btn5
         '
         Me.chi_edu_school_test_val_btn5.Location = New System.Drawing.Point(620, 17)
         Me.chi_edu_school_test_val_btn5.Name = "chi_edu_school_test_val_btn5"
         Me.chi_edu_school_test_val_btn5.Size = New System.Drawing.Size(100, 23)
-        Me.chi_edu_school_test_val_btn5.TabIndex = 18
+        Me.chi_edu_school_test_val_btn5.TabIndex = 17
         Me.chi_edu_school_test_val_btn5.Text = "教育費参考資料"
         Me.chi_edu_school_test_val_btn5.UseVisualStyleBackColor = True
         '
@@ -5319,6 +5324,7 @@ Partial Class Form1
         'chi_edu_all_val_panel5
         '
         Me.chi_edu_all_val_panel5.Controls.Add(Me.chi_edu_all_vals_label5)
+        Me.chi_edu_all_val_panel5.Controls.Add(Me.chi_edu_all_val_label5)
         Me.chi_edu_all_val_panel5.Controls.Add(Me.chi_edu_all_upval_label5)
         Me.chi_edu_all_val_panel5.Location = New System.Drawing.Point(851, 74)
         Me.chi_edu_all_val_panel5.Name = "chi_edu_all_val_panel5"
@@ -5334,13 +5340,21 @@ Partial Class Form1
         Me.chi_edu_all_vals_label5.TabIndex = 0
         Me.chi_edu_all_vals_label5.Text = "合計金額"
         '
+        'chi_edu_all_val_label5
+        '
+        Me.chi_edu_all_val_label5.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Child_edu_tbl5BindingSource, "all_val", True))
+        Me.chi_edu_all_val_label5.Location = New System.Drawing.Point(3, 17)
+        Me.chi_edu_all_val_label5.Name = "chi_edu_all_val_label5"
+        Me.chi_edu_all_val_label5.Size = New System.Drawing.Size(80, 12)
+        Me.chi_edu_all_val_label5.TabIndex = 1
+        '
         'chi_edu_all_upval_label5
         '
         Me.chi_edu_all_upval_label5.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Child_edu_tbl5BindingSource, "upall_val", True))
         Me.chi_edu_all_upval_label5.Location = New System.Drawing.Point(3, 30)
         Me.chi_edu_all_upval_label5.Name = "chi_edu_all_upval_label5"
         Me.chi_edu_all_upval_label5.Size = New System.Drawing.Size(80, 12)
-        Me.chi_edu_all_upval_label5.TabIndex = 1
+        Me.chi_edu_all_upval_label5.TabIndex = 2
         '
         'chi_edu6
         '
@@ -5356,6 +5370,7 @@ Partial Class Form1
         Me.chi_edu6.Controls.Add(Me.chi_edu_school_val_panel6)
         Me.chi_edu6.Controls.Add(Me.chi_edu_school_type_panel6)
         Me.chi_edu6.Controls.Add(Me.chi_edu_all_val_panel6)
+        Me.chi_edu6.Dock = System.Windows.Forms.DockStyle.Top
         Me.chi_edu6.Location = New System.Drawing.Point(6, 678)
         Me.chi_edu6.Name = "chi_edu6"
         Me.chi_edu6.Size = New System.Drawing.Size(951, 124)
@@ -5456,7 +5471,6 @@ Partial Class Form1
         Me.chi_edu_school_val_panel6.Controls.Add(Me.chi_edu_kind_val_det_btn6)
         Me.chi_edu_school_val_panel6.Controls.Add(Me.chi_edu_kind_val_label6)
         Me.chi_edu_school_val_panel6.Controls.Add(Me.chi_edu_school_val_label6)
-        Me.chi_edu_school_val_panel6.Controls.Add(Me.chi_edu_all_val_label6)
         Me.chi_edu_school_val_panel6.Controls.Add(Me.chi_edu_ele_school_val6)
         Me.chi_edu_school_val_panel6.Controls.Add(Me.chi_edu_school_test_val_btn6)
         Me.chi_edu_school_val_panel6.Location = New System.Drawing.Point(3, 74)
@@ -5604,28 +5618,20 @@ Partial Class Form1
         Me.chi_edu_school_val_label6.TabIndex = 15
         Me.chi_edu_school_val_label6.Text = "教育費"
         '
-        'chi_edu_all_val_label6
-        '
-        Me.chi_edu_all_val_label6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Child_edu_tbl6BindingSource, "all_val", True))
-        Me.chi_edu_all_val_label6.Location = New System.Drawing.Point(3, 17)
-        Me.chi_edu_all_val_label6.Name = "chi_edu_all_val_label6"
-        Me.chi_edu_all_val_label6.Size = New System.Drawing.Size(80, 12)
-        Me.chi_edu_all_val_label6.TabIndex = 16
-        '
         'chi_edu_ele_school_val6
         '
         Me.chi_edu_ele_school_val6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Child_edu_tbl6BindingSource, "ele_school_val", True))
         Me.chi_edu_ele_school_val6.Location = New System.Drawing.Point(180, 19)
         Me.chi_edu_ele_school_val6.Name = "chi_edu_ele_school_val6"
         Me.chi_edu_ele_school_val6.Size = New System.Drawing.Size(58, 19)
-        Me.chi_edu_ele_school_val6.TabIndex = 17
+        Me.chi_edu_ele_school_val6.TabIndex = 16
         '
         'chi_edu_school_test_val_btn6
         '
         Me.chi_edu_school_test_val_btn6.Location = New System.Drawing.Point(620, 17)
         Me.chi_edu_school_test_val_btn6.Name = "chi_edu_school_test_val_btn6"
         Me.chi_edu_school_test_val_btn6.Size = New System.Drawing.Size(100, 23)
-        Me.chi_edu_school_test_val_btn6.TabIndex = 18
+        Me.chi_edu_school_test_val_btn6.TabIndex = 17
         Me.chi_edu_school_test_val_btn6.Text = "教育費参考資料"
         Me.chi_edu_school_test_val_btn6.UseVisualStyleBackColor = True
         '
@@ -5810,6 +5816,7 @@ Partial Class Form1
         'chi_edu_all_val_panel6
         '
         Me.chi_edu_all_val_panel6.Controls.Add(Me.chi_edu_all_vals_label6)
+        Me.chi_edu_all_val_panel6.Controls.Add(Me.chi_edu_all_val_label6)
         Me.chi_edu_all_val_panel6.Controls.Add(Me.chi_edu_all_upval_label6)
         Me.chi_edu_all_val_panel6.Location = New System.Drawing.Point(851, 74)
         Me.chi_edu_all_val_panel6.Name = "chi_edu_all_val_panel6"
@@ -5825,13 +5832,21 @@ Partial Class Form1
         Me.chi_edu_all_vals_label6.TabIndex = 0
         Me.chi_edu_all_vals_label6.Text = "合計金額"
         '
+        'chi_edu_all_val_label6
+        '
+        Me.chi_edu_all_val_label6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Child_edu_tbl6BindingSource, "all_val", True))
+        Me.chi_edu_all_val_label6.Location = New System.Drawing.Point(3, 17)
+        Me.chi_edu_all_val_label6.Name = "chi_edu_all_val_label6"
+        Me.chi_edu_all_val_label6.Size = New System.Drawing.Size(80, 12)
+        Me.chi_edu_all_val_label6.TabIndex = 1
+        '
         'chi_edu_all_upval_label6
         '
         Me.chi_edu_all_upval_label6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Child_edu_tbl6BindingSource, "upall_val", True))
         Me.chi_edu_all_upval_label6.Location = New System.Drawing.Point(3, 30)
         Me.chi_edu_all_upval_label6.Name = "chi_edu_all_upval_label6"
         Me.chi_edu_all_upval_label6.Size = New System.Drawing.Size(80, 12)
-        Me.chi_edu_all_upval_label6.TabIndex = 1
+        Me.chi_edu_all_upval_label6.TabIndex = 2
         '
         'chi_edu7
         '
@@ -5847,6 +5862,7 @@ Partial Class Form1
         Me.chi_edu7.Controls.Add(Me.chi_edu_school_val_panel7)
         Me.chi_edu7.Controls.Add(Me.chi_edu_school_type_panel7)
         Me.chi_edu7.Controls.Add(Me.chi_edu_all_val_panel7)
+        Me.chi_edu7.Dock = System.Windows.Forms.DockStyle.Top
         Me.chi_edu7.Location = New System.Drawing.Point(6, 806)
         Me.chi_edu7.Name = "chi_edu7"
         Me.chi_edu7.Size = New System.Drawing.Size(951, 124)
@@ -5947,7 +5963,6 @@ Partial Class Form1
         Me.chi_edu_school_val_panel7.Controls.Add(Me.chi_edu_kind_val_det_btn7)
         Me.chi_edu_school_val_panel7.Controls.Add(Me.chi_edu_kind_val_label7)
         Me.chi_edu_school_val_panel7.Controls.Add(Me.chi_edu_school_val_label7)
-        Me.chi_edu_school_val_panel7.Controls.Add(Me.chi_edu_all_val_label7)
         Me.chi_edu_school_val_panel7.Controls.Add(Me.chi_edu_ele_school_val7)
         Me.chi_edu_school_val_panel7.Controls.Add(Me.chi_edu_school_test_val_btn7)
         Me.chi_edu_school_val_panel7.Location = New System.Drawing.Point(3, 74)
@@ -6095,28 +6110,20 @@ Partial Class Form1
         Me.chi_edu_school_val_label7.TabIndex = 15
         Me.chi_edu_school_val_label7.Text = "教育費"
         '
-        'chi_edu_all_val_label7
-        '
-        Me.chi_edu_all_val_label7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Child_edu_tbl7BindingSource, "all_val", True))
-        Me.chi_edu_all_val_label7.Location = New System.Drawing.Point(3, 17)
-        Me.chi_edu_all_val_label7.Name = "chi_edu_all_val_label7"
-        Me.chi_edu_all_val_label7.Size = New System.Drawing.Size(80, 12)
-        Me.chi_edu_all_val_label7.TabIndex = 16
-        '
         'chi_edu_ele_school_val7
         '
         Me.chi_edu_ele_school_val7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Child_edu_tbl7BindingSource, "ele_school_val", True))
         Me.chi_edu_ele_school_val7.Location = New System.Drawing.Point(180, 19)
         Me.chi_edu_ele_school_val7.Name = "chi_edu_ele_school_val7"
         Me.chi_edu_ele_school_val7.Size = New System.Drawing.Size(58, 19)
-        Me.chi_edu_ele_school_val7.TabIndex = 17
+        Me.chi_edu_ele_school_val7.TabIndex = 16
         '
         'chi_edu_school_test_val_btn7
         '
         Me.chi_edu_school_test_val_btn7.Location = New System.Drawing.Point(620, 17)
         Me.chi_edu_school_test_val_btn7.Name = "chi_edu_school_test_val_btn7"
         Me.chi_edu_school_test_val_btn7.Size = New System.Drawing.Size(100, 23)
-        Me.chi_edu_school_test_val_btn7.TabIndex = 18
+        Me.chi_edu_school_test_val_btn7.TabIndex = 17
         Me.chi_edu_school_test_val_btn7.Text = "教育費参考資料"
         Me.chi_edu_school_test_val_btn7.UseVisualStyleBackColor = True
         '
@@ -6301,6 +6308,7 @@ Partial Class Form1
         'chi_edu_all_val_panel7
         '
         Me.chi_edu_all_val_panel7.Controls.Add(Me.chi_edu_all_vals_label7)
+        Me.chi_edu_all_val_panel7.Controls.Add(Me.chi_edu_all_val_label7)
         Me.chi_edu_all_val_panel7.Controls.Add(Me.chi_edu_all_upval_label7)
         Me.chi_edu_all_val_panel7.Location = New System.Drawing.Point(851, 74)
         Me.chi_edu_all_val_panel7.Name = "chi_edu_all_val_panel7"
@@ -6316,13 +6324,21 @@ Partial Class Form1
         Me.chi_edu_all_vals_label7.TabIndex = 0
         Me.chi_edu_all_vals_label7.Text = "合計金額"
         '
+        'chi_edu_all_val_label7
+        '
+        Me.chi_edu_all_val_label7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Child_edu_tbl7BindingSource, "all_val", True))
+        Me.chi_edu_all_val_label7.Location = New System.Drawing.Point(3, 17)
+        Me.chi_edu_all_val_label7.Name = "chi_edu_all_val_label7"
+        Me.chi_edu_all_val_label7.Size = New System.Drawing.Size(80, 12)
+        Me.chi_edu_all_val_label7.TabIndex = 1
+        '
         'chi_edu_all_upval_label7
         '
         Me.chi_edu_all_upval_label7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Child_edu_tbl7BindingSource, "upall_val", True))
         Me.chi_edu_all_upval_label7.Location = New System.Drawing.Point(3, 30)
         Me.chi_edu_all_upval_label7.Name = "chi_edu_all_upval_label7"
         Me.chi_edu_all_upval_label7.Size = New System.Drawing.Size(80, 12)
-        Me.chi_edu_all_upval_label7.TabIndex = 1
+        Me.chi_edu_all_upval_label7.TabIndex = 2
         '
         'chi_edu8
         '
@@ -6338,6 +6354,7 @@ Partial Class Form1
         Me.chi_edu8.Controls.Add(Me.chi_edu_school_val_panel8)
         Me.chi_edu8.Controls.Add(Me.chi_edu_school_type_panel8)
         Me.chi_edu8.Controls.Add(Me.chi_edu_all_val_panel8)
+        Me.chi_edu8.Dock = System.Windows.Forms.DockStyle.Top
         Me.chi_edu8.Location = New System.Drawing.Point(6, 934)
         Me.chi_edu8.Name = "chi_edu8"
         Me.chi_edu8.Size = New System.Drawing.Size(951, 124)
@@ -6438,7 +6455,6 @@ Partial Class Form1
         Me.chi_edu_school_val_panel8.Controls.Add(Me.chi_edu_kind_val_det_btn8)
         Me.chi_edu_school_val_panel8.Controls.Add(Me.chi_edu_kind_val_label8)
         Me.chi_edu_school_val_panel8.Controls.Add(Me.chi_edu_school_val_label8)
-        Me.chi_edu_school_val_panel8.Controls.Add(Me.chi_edu_all_val_label8)
         Me.chi_edu_school_val_panel8.Controls.Add(Me.chi_edu_ele_school_val8)
         Me.chi_edu_school_val_panel8.Controls.Add(Me.chi_edu_school_test_val_btn8)
         Me.chi_edu_school_val_panel8.Location = New System.Drawing.Point(3, 74)
@@ -6586,28 +6602,20 @@ Partial Class Form1
         Me.chi_edu_school_val_label8.TabIndex = 15
         Me.chi_edu_school_val_label8.Text = "教育費"
         '
-        'chi_edu_all_val_label8
-        '
-        Me.chi_edu_all_val_label8.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Child_edu_tbl8BindingSource, "all_val", True))
-        Me.chi_edu_all_val_label8.Location = New System.Drawing.Point(3, 17)
-        Me.chi_edu_all_val_label8.Name = "chi_edu_all_val_label8"
-        Me.chi_edu_all_val_label8.Size = New System.Drawing.Size(80, 12)
-        Me.chi_edu_all_val_label8.TabIndex = 16
-        '
         'chi_edu_ele_school_val8
         '
         Me.chi_edu_ele_school_val8.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Child_edu_tbl8BindingSource, "ele_school_val", True))
         Me.chi_edu_ele_school_val8.Location = New System.Drawing.Point(180, 19)
         Me.chi_edu_ele_school_val8.Name = "chi_edu_ele_school_val8"
         Me.chi_edu_ele_school_val8.Size = New System.Drawing.Size(58, 19)
-        Me.chi_edu_ele_school_val8.TabIndex = 17
+        Me.chi_edu_ele_school_val8.TabIndex = 16
         '
         'chi_edu_school_test_val_btn8
         '
         Me.chi_edu_school_test_val_btn8.Location = New System.Drawing.Point(620, 17)
         Me.chi_edu_school_test_val_btn8.Name = "chi_edu_school_test_val_btn8"
         Me.chi_edu_school_test_val_btn8.Size = New System.Drawing.Size(100, 23)
-        Me.chi_edu_school_test_val_btn8.TabIndex = 18
+        Me.chi_edu_school_test_val_btn8.TabIndex = 17
         Me.chi_edu_school_test_val_btn8.Text = "教育費参考資料"
         Me.chi_edu_school_test_val_btn8.UseVisualStyleBackColor = True
         '
@@ -6792,6 +6800,7 @@ Partial Class Form1
         'chi_edu_all_val_panel8
         '
         Me.chi_edu_all_val_panel8.Controls.Add(Me.chi_edu_all_vals_label8)
+        Me.chi_edu_all_val_panel8.Controls.Add(Me.chi_edu_all_val_label8)
         Me.chi_edu_all_val_panel8.Controls.Add(Me.chi_edu_all_upval_label8)
         Me.chi_edu_all_val_panel8.Location = New System.Drawing.Point(851, 74)
         Me.chi_edu_all_val_panel8.Name = "chi_edu_all_val_panel8"
@@ -6807,19 +6816,28 @@ Partial Class Form1
         Me.chi_edu_all_vals_label8.TabIndex = 0
         Me.chi_edu_all_vals_label8.Text = "合計金額"
         '
+        'chi_edu_all_val_label8
+        '
+        Me.chi_edu_all_val_label8.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Child_edu_tbl8BindingSource, "all_val", True))
+        Me.chi_edu_all_val_label8.Location = New System.Drawing.Point(3, 17)
+        Me.chi_edu_all_val_label8.Name = "chi_edu_all_val_label8"
+        Me.chi_edu_all_val_label8.Size = New System.Drawing.Size(80, 12)
+        Me.chi_edu_all_val_label8.TabIndex = 1
+        '
         'chi_edu_all_upval_label8
         '
         Me.chi_edu_all_upval_label8.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Child_edu_tbl8BindingSource, "upall_val", True))
         Me.chi_edu_all_upval_label8.Location = New System.Drawing.Point(3, 30)
         Me.chi_edu_all_upval_label8.Name = "chi_edu_all_upval_label8"
         Me.chi_edu_all_upval_label8.Size = New System.Drawing.Size(80, 12)
-        Me.chi_edu_all_upval_label8.TabIndex = 1
+        Me.chi_edu_all_upval_label8.TabIndex = 2
         '
         'child_edu_all_panel
         '
         Me.child_edu_all_panel.Controls.Add(Me.child_edu_all_label)
         Me.child_edu_all_panel.Controls.Add(Me.child_edu_all_text)
         Me.child_edu_all_panel.Controls.Add(Me.child_edu_all_yen_label)
+        Me.child_edu_all_panel.Dock = System.Windows.Forms.DockStyle.Top
         Me.child_edu_all_panel.Location = New System.Drawing.Point(6, 1062)
         Me.child_edu_all_panel.Name = "child_edu_all_panel"
         Me.child_edu_all_panel.Size = New System.Drawing.Size(234, 29)
@@ -6855,6 +6873,7 @@ Partial Class Form1
         'child_mar_panel
         '
         Me.child_mar_panel.Controls.Add(Me.child_mar_group)
+        Me.child_mar_panel.Dock = System.Windows.Forms.DockStyle.Top
         Me.child_mar_panel.Location = New System.Drawing.Point(3, 1118)
         Me.child_mar_panel.Name = "child_mar_panel"
         Me.child_mar_panel.Size = New System.Drawing.Size(969, 221)
@@ -6903,7 +6922,7 @@ Partial Class Form1
         Me.childmar_fsno_colum.HeaderText = "お子様"
         Me.childmar_fsno_colum.Name = "childmar_fsno_colum"
         Me.childmar_fsno_colum.ValueMember = "fam_name"
-        Me.childmar_fsno_colum.Width = 60
+        Me.childmar_fsno_colum.Width = 90
         '
         'childmar_hopeaidage_colum
         '
@@ -7062,7 +7081,7 @@ Partial Class Form1
         Me.Column71.DataPropertyName = "future_inc_name"
         Me.Column71.HeaderText = "項目"
         Me.Column71.Name = "Column71"
-        Me.Column71.Width = 60
+        Me.Column71.Width = 180
         '
         'Column72
         '
@@ -7161,7 +7180,7 @@ Partial Class Form1
         Me.Column73.DataPropertyName = "future_pay_name"
         Me.Column73.HeaderText = "項目"
         Me.Column73.Name = "Column73"
-        Me.Column73.Width = 60
+        Me.Column73.Width = 180
         '
         'Column74
         '
@@ -7712,8 +7731,9 @@ Partial Class Form1
         'maineme_durable_goods_group
         '
         Me.maineme_durable_goods_group.Controls.Add(Me.maineme_durable_goods_chk)
-        Me.maineme_durable_goods_group.Controls.Add(Me.maineme_durable_goods_chg)
+        Me.maineme_durable_goods_group.Controls.Add(Me.maineme_durable_goods_chg_label)
         Me.maineme_durable_goods_group.Controls.Add(Me.maineme_durable_goods_chg_combo)
+        Me.maineme_durable_goods_group.Controls.Add(Me.maineme_durable_goods_chg)
         Me.maineme_durable_goods_group.Controls.Add(Me.maineme_durable_goods_datalist)
         Me.maineme_durable_goods_group.Controls.Add(Me.maineme_durable_goods_all_panel)
         Me.maineme_durable_goods_group.Location = New System.Drawing.Point(3, 3)
@@ -7734,13 +7754,14 @@ Partial Class Form1
         Me.maineme_durable_goods_chk.Text = "該当なし"
         Me.maineme_durable_goods_chk.UseVisualStyleBackColor = True
         '
-        'maineme_durable_goods_chg
+        'maineme_durable_goods_chg_label
         '
-        Me.maineme_durable_goods_chg.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.EmergencypattblBindingSource, "durable_goods_val", True))
-        Me.maineme_durable_goods_chg.Location = New System.Drawing.Point(77, 18)
-        Me.maineme_durable_goods_chg.Name = "maineme_durable_goods_chg"
-        Me.maineme_durable_goods_chg.Size = New System.Drawing.Size(90, 19)
-        Me.maineme_durable_goods_chg.TabIndex = 1
+        Me.maineme_durable_goods_chg_label.AutoSize = True
+        Me.maineme_durable_goods_chg_label.Location = New System.Drawing.Point(77, 22)
+        Me.maineme_durable_goods_chg_label.Name = "maineme_durable_goods_chg_label"
+        Me.maineme_durable_goods_chg_label.Size = New System.Drawing.Size(26, 12)
+        Me.maineme_durable_goods_chg_label.TabIndex = 1
+        Me.maineme_durable_goods_chg_label.Text = "変更"
         '
         'maineme_durable_goods_chg_combo
         '
@@ -7748,11 +7769,19 @@ Partial Class Form1
         Me.maineme_durable_goods_chg_combo.DataSource = Me.ChangemstBindingSource
         Me.maineme_durable_goods_chg_combo.DisplayMember = "change_name"
         Me.maineme_durable_goods_chg_combo.FormattingEnabled = True
-        Me.maineme_durable_goods_chg_combo.Location = New System.Drawing.Point(173, 18)
+        Me.maineme_durable_goods_chg_combo.Location = New System.Drawing.Point(105, 18)
         Me.maineme_durable_goods_chg_combo.Name = "maineme_durable_goods_chg_combo"
         Me.maineme_durable_goods_chg_combo.Size = New System.Drawing.Size(100, 20)
         Me.maineme_durable_goods_chg_combo.TabIndex = 2
         Me.maineme_durable_goods_chg_combo.ValueMember = "change_name"
+        '
+        'maineme_durable_goods_chg
+        '
+        Me.maineme_durable_goods_chg.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.EmergencypattblBindingSource, "durable_goods_val", True))
+        Me.maineme_durable_goods_chg.Location = New System.Drawing.Point(211, 18)
+        Me.maineme_durable_goods_chg.Name = "maineme_durable_goods_chg"
+        Me.maineme_durable_goods_chg.Size = New System.Drawing.Size(90, 19)
+        Me.maineme_durable_goods_chg.TabIndex = 3
         '
         'maineme_durable_goods_datalist
         '
@@ -7764,7 +7793,7 @@ Partial Class Form1
         Me.maineme_durable_goods_datalist.Name = "maineme_durable_goods_datalist"
         Me.maineme_durable_goods_datalist.RowTemplate.Height = 21
         Me.maineme_durable_goods_datalist.Size = New System.Drawing.Size(957, 130)
-        Me.maineme_durable_goods_datalist.TabIndex = 3
+        Me.maineme_durable_goods_datalist.TabIndex = 4
         '
         'mainemedurablegoods_name_colum
         '
@@ -7850,7 +7879,7 @@ Partial Class Form1
         Me.maineme_durable_goods_all_panel.Location = New System.Drawing.Point(6, 176)
         Me.maineme_durable_goods_all_panel.Name = "maineme_durable_goods_all_panel"
         Me.maineme_durable_goods_all_panel.Size = New System.Drawing.Size(190, 29)
-        Me.maineme_durable_goods_all_panel.TabIndex = 4
+        Me.maineme_durable_goods_all_panel.TabIndex = 5
         '
         'maineme_durable_goods_all_label
         '
@@ -7888,8 +7917,9 @@ Partial Class Form1
         'maineme_leisure_group
         '
         Me.maineme_leisure_group.Controls.Add(Me.maineme_leisure_chk)
-        Me.maineme_leisure_group.Controls.Add(Me.maineme_leisure_chg)
+        Me.maineme_leisure_group.Controls.Add(Me.maineme_leisure_chg_label)
         Me.maineme_leisure_group.Controls.Add(Me.maineme_leisure_chg_combo)
+        Me.maineme_leisure_group.Controls.Add(Me.maineme_leisure_chg)
         Me.maineme_leisure_group.Controls.Add(Me.maineme_leisure_datalist)
         Me.maineme_leisure_group.Controls.Add(Me.maineme_leisure_all_panel)
         Me.maineme_leisure_group.Location = New System.Drawing.Point(3, 3)
@@ -7910,13 +7940,14 @@ Partial Class Form1
         Me.maineme_leisure_chk.Text = "該当なし"
         Me.maineme_leisure_chk.UseVisualStyleBackColor = True
         '
-        'maineme_leisure_chg
+        'maineme_leisure_chg_label
         '
-        Me.maineme_leisure_chg.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.EmergencypattblBindingSource, "leisure_val", True))
-        Me.maineme_leisure_chg.Location = New System.Drawing.Point(77, 18)
-        Me.maineme_leisure_chg.Name = "maineme_leisure_chg"
-        Me.maineme_leisure_chg.Size = New System.Drawing.Size(90, 19)
-        Me.maineme_leisure_chg.TabIndex = 1
+        Me.maineme_leisure_chg_label.AutoSize = True
+        Me.maineme_leisure_chg_label.Location = New System.Drawing.Point(77, 22)
+        Me.maineme_leisure_chg_label.Name = "maineme_leisure_chg_label"
+        Me.maineme_leisure_chg_label.Size = New System.Drawing.Size(26, 12)
+        Me.maineme_leisure_chg_label.TabIndex = 1
+        Me.maineme_leisure_chg_label.Text = "変更"
         '
         'maineme_leisure_chg_combo
         '
@@ -7924,11 +7955,19 @@ Partial Class Form1
         Me.maineme_leisure_chg_combo.DataSource = Me.Changemst1BindingSource
         Me.maineme_leisure_chg_combo.DisplayMember = "change_name"
         Me.maineme_leisure_chg_combo.FormattingEnabled = True
-        Me.maineme_leisure_chg_combo.Location = New System.Drawing.Point(173, 18)
+        Me.maineme_leisure_chg_combo.Location = New System.Drawing.Point(105, 18)
         Me.maineme_leisure_chg_combo.Name = "maineme_leisure_chg_combo"
         Me.maineme_leisure_chg_combo.Size = New System.Drawing.Size(100, 20)
         Me.maineme_leisure_chg_combo.TabIndex = 2
         Me.maineme_leisure_chg_combo.ValueMember = "change_name"
+        '
+        'maineme_leisure_chg
+        '
+        Me.maineme_leisure_chg.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.EmergencypattblBindingSource, "leisure_val", True))
+        Me.maineme_leisure_chg.Location = New System.Drawing.Point(211, 18)
+        Me.maineme_leisure_chg.Name = "maineme_leisure_chg"
+        Me.maineme_leisure_chg.Size = New System.Drawing.Size(90, 19)
+        Me.maineme_leisure_chg.TabIndex = 3
         '
         'maineme_leisure_datalist
         '
@@ -7940,7 +7979,7 @@ Partial Class Form1
         Me.maineme_leisure_datalist.Name = "maineme_leisure_datalist"
         Me.maineme_leisure_datalist.RowTemplate.Height = 21
         Me.maineme_leisure_datalist.Size = New System.Drawing.Size(957, 130)
-        Me.maineme_leisure_datalist.TabIndex = 3
+        Me.maineme_leisure_datalist.TabIndex = 4
         '
         'mainemeleisure_name_colum
         '
@@ -8026,7 +8065,7 @@ Partial Class Form1
         Me.maineme_leisure_all_panel.Location = New System.Drawing.Point(6, 176)
         Me.maineme_leisure_all_panel.Name = "maineme_leisure_all_panel"
         Me.maineme_leisure_all_panel.Size = New System.Drawing.Size(202, 29)
-        Me.maineme_leisure_all_panel.TabIndex = 4
+        Me.maineme_leisure_all_panel.TabIndex = 5
         '
         'maineme_leisure_all_label
         '
@@ -8064,8 +8103,9 @@ Partial Class Form1
         'maineme_second_life_group
         '
         Me.maineme_second_life_group.Controls.Add(Me.maineme_second_life_chk)
-        Me.maineme_second_life_group.Controls.Add(Me.maineme_second_life_chg)
+        Me.maineme_second_life_group.Controls.Add(Me.maineme_second_life_chg_label)
         Me.maineme_second_life_group.Controls.Add(Me.maineme_second_life_chg_combo)
+        Me.maineme_second_life_group.Controls.Add(Me.maineme_second_life_chg)
         Me.maineme_second_life_group.Controls.Add(Me.maineme_second_life_datalist)
         Me.maineme_second_life_group.Controls.Add(Me.meineme_second_life_all_panel)
         Me.maineme_second_life_group.Location = New System.Drawing.Point(3, 3)
@@ -8086,13 +8126,14 @@ Partial Class Form1
         Me.maineme_second_life_chk.Text = "該当なし"
         Me.maineme_second_life_chk.UseVisualStyleBackColor = True
         '
-        'maineme_second_life_chg
+        'maineme_second_life_chg_label
         '
-        Me.maineme_second_life_chg.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.EmergencypattblBindingSource, "second_life_val", True))
-        Me.maineme_second_life_chg.Location = New System.Drawing.Point(77, 18)
-        Me.maineme_second_life_chg.Name = "maineme_second_life_chg"
-        Me.maineme_second_life_chg.Size = New System.Drawing.Size(90, 19)
-        Me.maineme_second_life_chg.TabIndex = 1
+        Me.maineme_second_life_chg_label.AutoSize = True
+        Me.maineme_second_life_chg_label.Location = New System.Drawing.Point(77, 22)
+        Me.maineme_second_life_chg_label.Name = "maineme_second_life_chg_label"
+        Me.maineme_second_life_chg_label.Size = New System.Drawing.Size(26, 12)
+        Me.maineme_second_life_chg_label.TabIndex = 1
+        Me.maineme_second_life_chg_label.Text = "変更"
         '
         'maineme_second_life_chg_combo
         '
@@ -8100,11 +8141,19 @@ Partial Class Form1
         Me.maineme_second_life_chg_combo.DataSource = Me.Changemst2BindingSource
         Me.maineme_second_life_chg_combo.DisplayMember = "change_name"
         Me.maineme_second_life_chg_combo.FormattingEnabled = True
-        Me.maineme_second_life_chg_combo.Location = New System.Drawing.Point(173, 18)
+        Me.maineme_second_life_chg_combo.Location = New System.Drawing.Point(105, 18)
         Me.maineme_second_life_chg_combo.Name = "maineme_second_life_chg_combo"
         Me.maineme_second_life_chg_combo.Size = New System.Drawing.Size(100, 20)
         Me.maineme_second_life_chg_combo.TabIndex = 2
         Me.maineme_second_life_chg_combo.ValueMember = "change_name"
+        '
+        'maineme_second_life_chg
+        '
+        Me.maineme_second_life_chg.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.EmergencypattblBindingSource, "second_life_val", True))
+        Me.maineme_second_life_chg.Location = New System.Drawing.Point(211, 18)
+        Me.maineme_second_life_chg.Name = "maineme_second_life_chg"
+        Me.maineme_second_life_chg.Size = New System.Drawing.Size(90, 19)
+        Me.maineme_second_life_chg.TabIndex = 3
         '
         'maineme_second_life_datalist
         '
@@ -8116,7 +8165,7 @@ Partial Class Form1
         Me.maineme_second_life_datalist.Name = "maineme_second_life_datalist"
         Me.maineme_second_life_datalist.RowTemplate.Height = 21
         Me.maineme_second_life_datalist.Size = New System.Drawing.Size(957, 130)
-        Me.maineme_second_life_datalist.TabIndex = 3
+        Me.maineme_second_life_datalist.TabIndex = 4
         '
         'mainemesecondlife_yutoristartage_colum
         '
@@ -8174,7 +8223,7 @@ Partial Class Form1
         Me.meineme_second_life_all_panel.Location = New System.Drawing.Point(6, 176)
         Me.meineme_second_life_all_panel.Name = "meineme_second_life_all_panel"
         Me.meineme_second_life_all_panel.Size = New System.Drawing.Size(214, 29)
-        Me.meineme_second_life_all_panel.TabIndex = 4
+        Me.meineme_second_life_all_panel.TabIndex = 5
         '
         'maineme_second_life_all_label
         '
@@ -8245,8 +8294,8 @@ Partial Class Form1
         '
         'maineme_child_lifeeve_tab
         '
-        Me.maineme_child_lifeeve_tab.Controls.Add(Me.maineme_child_edu_panel)
         Me.maineme_child_lifeeve_tab.Controls.Add(Me.maineme_child_mar_panel)
+        Me.maineme_child_lifeeve_tab.Controls.Add(Me.maineme_child_edu_panel)
         Me.maineme_child_lifeeve_tab.AutoScroll = True
         Me.maineme_child_lifeeve_tab.Location = New System.Drawing.Point(4, 22)
         Me.maineme_child_lifeeve_tab.Name = "maineme_child_lifeeve_tab"
@@ -8257,16 +8306,23 @@ Partial Class Form1
         '
         'maineme_child_edu_panel
         '
+        Me.maineme_child_edu_panel.AutoSize = True
+        Me.maineme_child_edu_panel.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
         Me.maineme_child_edu_panel.Controls.Add(Me.maineme_child_edu_group)
+        Me.maineme_child_edu_panel.Dock = System.Windows.Forms.DockStyle.Top
         Me.maineme_child_edu_panel.Location = New System.Drawing.Point(3, 3)
         Me.maineme_child_edu_panel.Name = "maineme_child_edu_panel"
+        Me.maineme_child_edu_panel.Padding = New System.Windows.Forms.Padding(3, 3, 3, 3)
         Me.maineme_child_edu_panel.Size = New System.Drawing.Size(975, 1111)
         Me.maineme_child_edu_panel.TabIndex = 0
         '
         'maineme_child_edu_group
         '
+        Me.maineme_child_edu_group.AutoSize = True
+        Me.maineme_child_edu_group.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
         Me.maineme_child_edu_group.Controls.Add(Me.maineme_child_edu_chk)
         Me.maineme_child_edu_group.Controls.Add(Me.maineme_child_edu_kind_att_label)
+        Me.maineme_child_edu_group.Controls.Add(Me.maineme_child_edu_all_panel)
         Me.maineme_child_edu_group.Controls.Add(Me.maineme_chi_edu8)
         Me.maineme_child_edu_group.Controls.Add(Me.maineme_chi_edu7)
         Me.maineme_child_edu_group.Controls.Add(Me.maineme_chi_edu6)
@@ -8275,9 +8331,10 @@ Partial Class Form1
         Me.maineme_child_edu_group.Controls.Add(Me.maineme_chi_edu3)
         Me.maineme_child_edu_group.Controls.Add(Me.maineme_chi_edu2)
         Me.maineme_child_edu_group.Controls.Add(Me.maineme_chi_edu1)
-        Me.maineme_child_edu_group.Controls.Add(Me.maineme_child_edu_all_panel)
+        Me.maineme_child_edu_group.Dock = System.Windows.Forms.DockStyle.Top
         Me.maineme_child_edu_group.Location = New System.Drawing.Point(3, 3)
         Me.maineme_child_edu_group.Name = "maineme_child_edu_group"
+        Me.maineme_child_edu_group.Padding = New System.Windows.Forms.Padding(6, 25, 6, 6)
         Me.maineme_child_edu_group.Size = New System.Drawing.Size(969, 1101)
         Me.maineme_child_edu_group.TabIndex = 0
         Me.maineme_child_edu_group.TabStop = False
@@ -8303,1006 +8360,945 @@ Partial Class Form1
         Me.maineme_child_edu_kind_att_label.TabIndex = 1
         Me.maineme_child_edu_kind_att_label.Text = "※幼稚園から大学までの教育費を入力してください。"
         '
-        'maineme_chi_edu8
-        '
-        Me.maineme_chi_edu8.Controls.Add(Me.maineme_chi_edu_grade_label8)
-        Me.maineme_chi_edu8.Controls.Add(Me.maineme_chi_edu_year_label8)
-        Me.maineme_chi_edu8.Controls.Add(Me.maineme_chi_edu_year_text8)
-        Me.maineme_chi_edu8.Controls.Add(Me.maineme_chi_edu_status_label8)
-        Me.maineme_chi_edu8.Controls.Add(Me.maineme_chi_edu_status_combo8)
-        Me.maineme_chi_edu8.Controls.Add(Me.maineme_chi_edu_fs_age_label8)
-        Me.maineme_chi_edu8.Controls.Add(Me.maineme_chi_edu_age_label8)
-        Me.maineme_chi_edu8.Controls.Add(Me.maineme_chi_edu_fsno_label8)
-        Me.maineme_chi_edu8.Controls.Add(Me.maineme_chi_edu_fsno_text8)
-        Me.maineme_chi_edu8.Controls.Add(Me.maineme_chi_edu_school_val_panel8)
-        Me.maineme_chi_edu8.Controls.Add(Me.maineme_chi_edu_school_type_panel8)
-        Me.maineme_chi_edu8.Controls.Add(Me.maineme_chi_edu_all_val_panel8)
-        Me.maineme_chi_edu8.Location = New System.Drawing.Point(6, 38)
-        Me.maineme_chi_edu8.Name = "maineme_chi_edu8"
-        Me.maineme_chi_edu8.Size = New System.Drawing.Size(957, 124)
-        Me.maineme_chi_edu8.TabIndex = 2
-        '
-        'maineme_chi_edu_grade_label8
-        '
-        Me.maineme_chi_edu_grade_label8.AutoSize = True
-        Me.maineme_chi_edu_grade_label8.Location = New System.Drawing.Point(413, 8)
-        Me.maineme_chi_edu_grade_label8.Name = "maineme_chi_edu_grade_label8"
-        Me.maineme_chi_edu_grade_label8.Size = New System.Drawing.Size(30, 12)
-        Me.maineme_chi_edu_grade_label8.TabIndex = 0
-        Me.maineme_chi_edu_grade_label8.Text = "年生"
-        '
-        'maineme_chi_edu_year_label8
-        '
-        Me.maineme_chi_edu_year_label8.AutoSize = True
-        Me.maineme_chi_edu_year_label8.Location = New System.Drawing.Point(351, 8)
-        Me.maineme_chi_edu_year_label8.Name = "maineme_chi_edu_year_label8"
-        Me.maineme_chi_edu_year_label8.Size = New System.Drawing.Size(30, 12)
-        Me.maineme_chi_edu_year_label8.TabIndex = 1
-        Me.maineme_chi_edu_year_label8.Text = "学年"
-        '
-        'maineme_chi_edu_year_text8
-        '
-        Me.maineme_chi_edu_year_text8.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_8BindingSource, "sch_status_grade", True))
-        Me.maineme_chi_edu_year_text8.Location = New System.Drawing.Point(387, 8)
-        Me.maineme_chi_edu_year_text8.Name = "maineme_chi_edu_year_text8"
-        Me.maineme_chi_edu_year_text8.Size = New System.Drawing.Size(20, 12)
-        Me.maineme_chi_edu_year_text8.TabIndex = 2
-        '
-        'maineme_chi_edu_status_label8
-        '
-        Me.maineme_chi_edu_status_label8.AutoSize = True
-        Me.maineme_chi_edu_status_label8.Location = New System.Drawing.Point(229, 8)
-        Me.maineme_chi_edu_status_label8.Name = "maineme_chi_edu_status_label8"
-        Me.maineme_chi_edu_status_label8.Size = New System.Drawing.Size(50, 12)
-        Me.maineme_chi_edu_status_label8.TabIndex = 3
-        Me.maineme_chi_edu_status_label8.Text = "就学状況"
-        '
-        'maineme_chi_edu_status_combo8
-        '
-        Me.maineme_chi_edu_status_combo8.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_8BindingSource, "sch_status_mno", True))
-        Me.maineme_chi_edu_status_combo8.Location = New System.Drawing.Point(285, 8)
-        Me.maineme_chi_edu_status_combo8.Name = "maineme_chi_edu_status_combo8"
-        Me.maineme_chi_edu_status_combo8.Size = New System.Drawing.Size(60, 12)
-        Me.maineme_chi_edu_status_combo8.TabIndex = 4
-        '
-        'maineme_chi_edu_fs_age_label8
-        '
-        Me.maineme_chi_edu_fs_age_label8.AutoSize = True
-        Me.maineme_chi_edu_fs_age_label8.Location = New System.Drawing.Point(183, 8)
-        Me.maineme_chi_edu_fs_age_label8.Name = "maineme_chi_edu_fs_age_label8"
-        Me.maineme_chi_edu_fs_age_label8.Size = New System.Drawing.Size(40, 12)
-        Me.maineme_chi_edu_fs_age_label8.TabIndex = 5
-        '
-        'maineme_chi_edu_age_label8
-        '
-        Me.maineme_chi_edu_age_label8.AutoSize = True
-        Me.maineme_chi_edu_age_label8.Location = New System.Drawing.Point(147, 8)
-        Me.maineme_chi_edu_age_label8.Name = "maineme_chi_edu_age_label8"
-        Me.maineme_chi_edu_age_label8.Size = New System.Drawing.Size(30, 12)
-        Me.maineme_chi_edu_age_label8.TabIndex = 6
-        Me.maineme_chi_edu_age_label8.Text = "年齢"
-        '
-        'maineme_chi_edu_fsno_label8
-        '
-        Me.maineme_chi_edu_fsno_label8.AutoSize = True
-        Me.maineme_chi_edu_fsno_label8.Location = New System.Drawing.Point(5, 8)
-        Me.maineme_chi_edu_fsno_label8.Name = "maineme_chi_edu_fsno_label8"
-        Me.maineme_chi_edu_fsno_label8.Size = New System.Drawing.Size(40, 12)
-        Me.maineme_chi_edu_fsno_label8.TabIndex = 7
-        Me.maineme_chi_edu_fsno_label8.Text = "お子様"
-        '
-        'maineme_chi_edu_fsno_text8
-        '
-        Me.maineme_chi_edu_fsno_text8.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_8BindingSource, "child_edu_fs_no", True))
-        Me.maineme_chi_edu_fsno_text8.Location = New System.Drawing.Point(51, 8)
-        Me.maineme_chi_edu_fsno_text8.Name = "maineme_chi_edu_fsno_text8"
-        Me.maineme_chi_edu_fsno_text8.Size = New System.Drawing.Size(90, 12)
-        Me.maineme_chi_edu_fsno_text8.TabIndex = 8
-        '
-        'maineme_chi_edu_school_val_panel8
-        '
-        Me.maineme_chi_edu_school_val_panel8.Controls.Add(Me.maineme_chi_edu_college_school_val8)
-        Me.maineme_chi_edu_school_val_panel8.Controls.Add(Me.maineme_chi_edu_mid_school_val8)
-        Me.maineme_chi_edu_school_val_panel8.Controls.Add(Me.maineme_chi_edu_kind_school_val8)
-        Me.maineme_chi_edu_school_val_panel8.Controls.Add(Me.maineme_chi_edu_colleges_val_label8)
-        Me.maineme_chi_edu_school_val_panel8.Controls.Add(Me.maineme_chi_edu_college_val_det_btn8)
-        Me.maineme_chi_edu_school_val_panel8.Controls.Add(Me.maineme_chi_edu_college_val_label8)
-        Me.maineme_chi_edu_school_val_panel8.Controls.Add(Me.maineme_chi_edu_high_val_det_btn8)
-        Me.maineme_chi_edu_school_val_panel8.Controls.Add(Me.maineme_chi_edu_high_val_label8)
-        Me.maineme_chi_edu_school_val_panel8.Controls.Add(Me.maineme_chi_edu_mid_val_det_btn8)
-        Me.maineme_chi_edu_school_val_panel8.Controls.Add(Me.maineme_chi_edu_mid_val_label8)
-        Me.maineme_chi_edu_school_val_panel8.Controls.Add(Me.maineme_chi_edu_ele_val_det_btn8)
-        Me.maineme_chi_edu_school_val_panel8.Controls.Add(Me.maineme_chi_edu_ele_val_label8)
-        Me.maineme_chi_edu_school_val_panel8.Controls.Add(Me.maineme_chi_edu_kind_val_det_btn8)
-        Me.maineme_chi_edu_school_val_panel8.Controls.Add(Me.maineme_chi_edu_kind_val_label8)
-        Me.maineme_chi_edu_school_val_panel8.Controls.Add(Me.maineme_chi_edu_school_val_label8)
-        Me.maineme_chi_edu_school_val_panel8.Controls.Add(Me.maineme_chi_edu_all_val_label8)
-        Me.maineme_chi_edu_school_val_panel8.Controls.Add(Me.maineme_chi_edu_ele_school_val8)
-        Me.maineme_chi_edu_school_val_panel8.Controls.Add(Me.maineme_chi_edu_high_school_val8)
-        Me.maineme_chi_edu_school_val_panel8.Controls.Add(Me.maineme_chi_edu_school_test_val_btn8)
-        Me.maineme_chi_edu_school_val_panel8.Location = New System.Drawing.Point(3, 74)
-        Me.maineme_chi_edu_school_val_panel8.Name = "maineme_chi_edu_school_val_panel8"
-        Me.maineme_chi_edu_school_val_panel8.Size = New System.Drawing.Size(845, 46)
-        Me.maineme_chi_edu_school_val_panel8.TabIndex = 9
-        '
-        'maineme_chi_edu_college_school_val8
-        '
-        Me.maineme_chi_edu_college_school_val8.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_8BindingSource, "univ_school_val", True))
-        Me.maineme_chi_edu_college_school_val8.Location = New System.Drawing.Point(510, 19)
-        Me.maineme_chi_edu_college_school_val8.Name = "maineme_chi_edu_college_school_val8"
-        Me.maineme_chi_edu_college_school_val8.Size = New System.Drawing.Size(58, 19)
-        Me.maineme_chi_edu_college_school_val8.TabIndex = 0
-        '
-        'maineme_chi_edu_mid_school_val8
-        '
-        Me.maineme_chi_edu_mid_school_val8.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_8BindingSource, "mid_school_val", True))
-        Me.maineme_chi_edu_mid_school_val8.Location = New System.Drawing.Point(290, 19)
-        Me.maineme_chi_edu_mid_school_val8.Name = "maineme_chi_edu_mid_school_val8"
-        Me.maineme_chi_edu_mid_school_val8.Size = New System.Drawing.Size(58, 19)
-        Me.maineme_chi_edu_mid_school_val8.TabIndex = 1
-        '
-        'maineme_chi_edu_kind_school_val8
-        '
-        Me.maineme_chi_edu_kind_school_val8.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_8BindingSource, "kind_school_val", True))
-        Me.maineme_chi_edu_kind_school_val8.Location = New System.Drawing.Point(70, 19)
-        Me.maineme_chi_edu_kind_school_val8.Name = "maineme_chi_edu_kind_school_val8"
-        Me.maineme_chi_edu_kind_school_val8.Size = New System.Drawing.Size(58, 19)
-        Me.maineme_chi_edu_kind_school_val8.TabIndex = 2
-        '
-        'maineme_chi_edu_colleges_val_label8
-        '
-        Me.maineme_chi_edu_colleges_val_label8.AutoSize = True
-        Me.maineme_chi_edu_colleges_val_label8.Location = New System.Drawing.Point(620, 3)
-        Me.maineme_chi_edu_colleges_val_label8.Name = "maineme_chi_edu_colleges_val_label8"
-        Me.maineme_chi_edu_colleges_val_label8.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_colleges_val_label8.TabIndex = 3
-        Me.maineme_chi_edu_colleges_val_label8.Text = "大学等"
-        '
-        'maineme_chi_edu_college_val_det_btn8
-        '
-        Me.maineme_chi_edu_college_val_det_btn8.Location = New System.Drawing.Point(570, 18)
-        Me.maineme_chi_edu_college_val_det_btn8.Name = "maineme_chi_edu_college_val_det_btn8"
-        Me.maineme_chi_edu_college_val_det_btn8.Size = New System.Drawing.Size(40, 21)
-        Me.maineme_chi_edu_college_val_det_btn8.TabIndex = 4
-        Me.maineme_chi_edu_college_val_det_btn8.Text = "詳細"
-        Me.maineme_chi_edu_college_val_det_btn8.UseVisualStyleBackColor = True
-        '
-        'maineme_chi_edu_college_val_label8
-        '
-        Me.maineme_chi_edu_college_val_label8.AutoSize = True
-        Me.maineme_chi_edu_college_val_label8.Location = New System.Drawing.Point(510, 3)
-        Me.maineme_chi_edu_college_val_label8.Name = "maineme_chi_edu_college_val_label8"
-        Me.maineme_chi_edu_college_val_label8.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_college_val_label8.TabIndex = 5
-        Me.maineme_chi_edu_college_val_label8.Text = "大学"
-        '
-        'maineme_chi_edu_high_val_det_btn8
-        '
-        Me.maineme_chi_edu_high_val_det_btn8.Location = New System.Drawing.Point(460, 18)
-        Me.maineme_chi_edu_high_val_det_btn8.Name = "maineme_chi_edu_high_val_det_btn8"
-        Me.maineme_chi_edu_high_val_det_btn8.Size = New System.Drawing.Size(40, 21)
-        Me.maineme_chi_edu_high_val_det_btn8.TabIndex = 6
-        Me.maineme_chi_edu_high_val_det_btn8.Text = "詳細"
-        Me.maineme_chi_edu_high_val_det_btn8.UseVisualStyleBackColor = True
-        '
-        'maineme_chi_edu_high_val_label8
-        '
-        Me.maineme_chi_edu_high_val_label8.AutoSize = True
-        Me.maineme_chi_edu_high_val_label8.Location = New System.Drawing.Point(400, 3)
-        Me.maineme_chi_edu_high_val_label8.Name = "maineme_chi_edu_high_val_label8"
-        Me.maineme_chi_edu_high_val_label8.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_high_val_label8.TabIndex = 7
-        Me.maineme_chi_edu_high_val_label8.Text = "高校"
-        '
-        'maineme_chi_edu_mid_val_det_btn8
-        '
-        Me.maineme_chi_edu_mid_val_det_btn8.Location = New System.Drawing.Point(350, 18)
-        Me.maineme_chi_edu_mid_val_det_btn8.Name = "maineme_chi_edu_mid_val_det_btn8"
-        Me.maineme_chi_edu_mid_val_det_btn8.Size = New System.Drawing.Size(40, 21)
-        Me.maineme_chi_edu_mid_val_det_btn8.TabIndex = 8
-        Me.maineme_chi_edu_mid_val_det_btn8.Text = "詳細"
-        Me.maineme_chi_edu_mid_val_det_btn8.UseVisualStyleBackColor = True
-        '
-        'maineme_chi_edu_mid_val_label8
-        '
-        Me.maineme_chi_edu_mid_val_label8.AutoSize = True
-        Me.maineme_chi_edu_mid_val_label8.Location = New System.Drawing.Point(290, 3)
-        Me.maineme_chi_edu_mid_val_label8.Name = "maineme_chi_edu_mid_val_label8"
-        Me.maineme_chi_edu_mid_val_label8.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_mid_val_label8.TabIndex = 9
-        Me.maineme_chi_edu_mid_val_label8.Text = "中学校"
-        '
-        'maineme_chi_edu_ele_val_det_btn8
-        '
-        Me.maineme_chi_edu_ele_val_det_btn8.Location = New System.Drawing.Point(240, 18)
-        Me.maineme_chi_edu_ele_val_det_btn8.Name = "maineme_chi_edu_ele_val_det_btn8"
-        Me.maineme_chi_edu_ele_val_det_btn8.Size = New System.Drawing.Size(40, 21)
-        Me.maineme_chi_edu_ele_val_det_btn8.TabIndex = 10
-        Me.maineme_chi_edu_ele_val_det_btn8.Text = "詳細"
-        Me.maineme_chi_edu_ele_val_det_btn8.UseVisualStyleBackColor = True
-        '
-        'maineme_chi_edu_ele_val_label8
-        '
-        Me.maineme_chi_edu_ele_val_label8.AutoSize = True
-        Me.maineme_chi_edu_ele_val_label8.Location = New System.Drawing.Point(180, 3)
-        Me.maineme_chi_edu_ele_val_label8.Name = "maineme_chi_edu_ele_val_label8"
-        Me.maineme_chi_edu_ele_val_label8.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_ele_val_label8.TabIndex = 11
-        Me.maineme_chi_edu_ele_val_label8.Text = "小学校"
-        '
-        'maineme_chi_edu_kind_val_det_btn8
-        '
-        Me.maineme_chi_edu_kind_val_det_btn8.Location = New System.Drawing.Point(130, 18)
-        Me.maineme_chi_edu_kind_val_det_btn8.Name = "maineme_chi_edu_kind_val_det_btn8"
-        Me.maineme_chi_edu_kind_val_det_btn8.Size = New System.Drawing.Size(40, 21)
-        Me.maineme_chi_edu_kind_val_det_btn8.TabIndex = 12
-        Me.maineme_chi_edu_kind_val_det_btn8.Text = "詳細"
-        Me.maineme_chi_edu_kind_val_det_btn8.UseVisualStyleBackColor = True
-        '
-        'maineme_chi_edu_kind_val_label8
-        '
-        Me.maineme_chi_edu_kind_val_label8.AutoSize = True
-        Me.maineme_chi_edu_kind_val_label8.Location = New System.Drawing.Point(70, 3)
-        Me.maineme_chi_edu_kind_val_label8.Name = "maineme_chi_edu_kind_val_label8"
-        Me.maineme_chi_edu_kind_val_label8.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_kind_val_label8.TabIndex = 13
-        Me.maineme_chi_edu_kind_val_label8.Text = "幼稚園"
-        '
-        'maineme_chi_edu_school_val_label8
-        '
-        Me.maineme_chi_edu_school_val_label8.AutoSize = True
-        Me.maineme_chi_edu_school_val_label8.Location = New System.Drawing.Point(5, 24)
-        Me.maineme_chi_edu_school_val_label8.Name = "maineme_chi_edu_school_val_label8"
-        Me.maineme_chi_edu_school_val_label8.Size = New System.Drawing.Size(60, 12)
-        Me.maineme_chi_edu_school_val_label8.TabIndex = 14
-        Me.maineme_chi_edu_school_val_label8.Text = "教育費"
-        '
-        'maineme_chi_edu_all_val_label8
-        '
-        Me.maineme_chi_edu_all_val_label8.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_8BindingSource, "all_val", True))
-        Me.maineme_chi_edu_all_val_label8.Location = New System.Drawing.Point(3, 17)
-        Me.maineme_chi_edu_all_val_label8.Name = "maineme_chi_edu_all_val_label8"
-        Me.maineme_chi_edu_all_val_label8.Size = New System.Drawing.Size(80, 12)
-        Me.maineme_chi_edu_all_val_label8.TabIndex = 15
-        '
-        'maineme_chi_edu_ele_school_val8
-        '
-        Me.maineme_chi_edu_ele_school_val8.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_8BindingSource, "ele_school_val", True))
-        Me.maineme_chi_edu_ele_school_val8.Location = New System.Drawing.Point(180, 19)
-        Me.maineme_chi_edu_ele_school_val8.Name = "maineme_chi_edu_ele_school_val8"
-        Me.maineme_chi_edu_ele_school_val8.Size = New System.Drawing.Size(58, 19)
-        Me.maineme_chi_edu_ele_school_val8.TabIndex = 16
-        '
-        'maineme_chi_edu_high_school_val8
-        '
-        Me.maineme_chi_edu_high_school_val8.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_8BindingSource, "high_school_val", True))
-        Me.maineme_chi_edu_high_school_val8.Location = New System.Drawing.Point(400, 19)
-        Me.maineme_chi_edu_high_school_val8.Name = "maineme_chi_edu_high_school_val8"
-        Me.maineme_chi_edu_high_school_val8.Size = New System.Drawing.Size(58, 19)
-        Me.maineme_chi_edu_high_school_val8.TabIndex = 17
-        '
-        'maineme_chi_edu_school_test_val_btn8
-        '
-        Me.maineme_chi_edu_school_test_val_btn8.Location = New System.Drawing.Point(620, 17)
-        Me.maineme_chi_edu_school_test_val_btn8.Name = "maineme_chi_edu_school_test_val_btn8"
-        Me.maineme_chi_edu_school_test_val_btn8.Size = New System.Drawing.Size(100, 23)
-        Me.maineme_chi_edu_school_test_val_btn8.TabIndex = 18
-        Me.maineme_chi_edu_school_test_val_btn8.Text = "教育費参考資料"
-        Me.maineme_chi_edu_school_test_val_btn8.UseVisualStyleBackColor = True
-        '
-        'maineme_chi_edu_school_type_panel8
-        '
-        Me.maineme_chi_edu_school_type_panel8.Controls.Add(Me.maineme_chi_edu_area_mno8)
-        Me.maineme_chi_edu_school_type_panel8.Controls.Add(Me.maineme_chi_edu_area_label8)
-        Me.maineme_chi_edu_school_type_panel8.Controls.Add(Me.maineme_chi_edu_study_mno8)
-        Me.maineme_chi_edu_school_type_panel8.Controls.Add(Me.maineme_chi_edu_colleges_label8)
-        Me.maineme_chi_edu_school_type_panel8.Controls.Add(Me.maineme_chi_edu_college_mno8)
-        Me.maineme_chi_edu_school_type_panel8.Controls.Add(Me.maineme_chi_edu_high_school_mno8)
-        Me.maineme_chi_edu_school_type_panel8.Controls.Add(Me.maineme_chi_edu_mid_school_mno8)
-        Me.maineme_chi_edu_school_type_panel8.Controls.Add(Me.maineme_chi_edu_ele_school_mno8)
-        Me.maineme_chi_edu_school_type_panel8.Controls.Add(Me.maineme_chi_edu_kind_school_mno8)
-        Me.maineme_chi_edu_school_type_panel8.Controls.Add(Me.maineme_chi_edu_school_type_label8)
-        Me.maineme_chi_edu_school_type_panel8.Controls.Add(Me.maineme_chi_edu_college_label8)
-        Me.maineme_chi_edu_school_type_panel8.Controls.Add(Me.maineme_chi_edu_high_school_label8)
-        Me.maineme_chi_edu_school_type_panel8.Controls.Add(Me.maineme_chi_edu_mid_school_label8)
-        Me.maineme_chi_edu_school_type_panel8.Controls.Add(Me.maineme_chi_edu_ele_school_label8)
-        Me.maineme_chi_edu_school_type_panel8.Controls.Add(Me.maineme_chi_edu_kind_school_label8)
-        Me.maineme_chi_edu_school_type_panel8.Location = New System.Drawing.Point(3, 26)
-        Me.maineme_chi_edu_school_type_panel8.Name = "maineme_chi_edu_school_type_panel8"
-        Me.maineme_chi_edu_school_type_panel8.Size = New System.Drawing.Size(947, 46)
-        Me.maineme_chi_edu_school_type_panel8.TabIndex = 10
-        '
-        'maineme_chi_edu_area_mno8
-        '
-        Me.maineme_chi_edu_area_mno8.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_8BindingSource, "area_mno", True))
-        Me.maineme_chi_edu_area_mno8.DataSource = Me.Areamst71BindingSource
-        Me.maineme_chi_edu_area_mno8.DisplayMember = "area_name"
-        Me.maineme_chi_edu_area_mno8.FormattingEnabled = True
-        Me.maineme_chi_edu_area_mno8.Location = New System.Drawing.Point(730, 19)
-        Me.maineme_chi_edu_area_mno8.Name = "maineme_chi_edu_area_mno8"
-        Me.maineme_chi_edu_area_mno8.Size = New System.Drawing.Size(100, 20)
-        Me.maineme_chi_edu_area_mno8.TabIndex = 0
-        Me.maineme_chi_edu_area_mno8.ValueMember = "area_name"
-        '
-        'maineme_chi_edu_area_label8
-        '
-        Me.maineme_chi_edu_area_label8.AutoSize = True
-        Me.maineme_chi_edu_area_label8.Location = New System.Drawing.Point(730, 3)
-        Me.maineme_chi_edu_area_label8.Name = "maineme_chi_edu_area_label8"
-        Me.maineme_chi_edu_area_label8.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_area_label8.TabIndex = 1
-        Me.maineme_chi_edu_area_label8.Text = "住まい"
-        '
-        'maineme_chi_edu_study_mno8
-        '
-        Me.maineme_chi_edu_study_mno8.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_8BindingSource, "study_mno", True))
-        Me.maineme_chi_edu_study_mno8.DataSource = Me.Studymst71BindingSource
-        Me.maineme_chi_edu_study_mno8.DisplayMember = "study_name"
-        Me.maineme_chi_edu_study_mno8.FormattingEnabled = True
-        Me.maineme_chi_edu_study_mno8.Location = New System.Drawing.Point(620, 19)
-        Me.maineme_chi_edu_study_mno8.Name = "maineme_chi_edu_study_mno8"
-        Me.maineme_chi_edu_study_mno8.Size = New System.Drawing.Size(100, 20)
-        Me.maineme_chi_edu_study_mno8.TabIndex = 2
-        Me.maineme_chi_edu_study_mno8.ValueMember = "study_name"
-        '
-        'maineme_chi_edu_colleges_label8
-        '
-        Me.maineme_chi_edu_colleges_label8.AutoSize = True
-        Me.maineme_chi_edu_colleges_label8.Location = New System.Drawing.Point(620, 3)
-        Me.maineme_chi_edu_colleges_label8.Name = "maineme_chi_edu_colleges_label8"
-        Me.maineme_chi_edu_colleges_label8.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_colleges_label8.TabIndex = 3
-        Me.maineme_chi_edu_colleges_label8.Text = "学部"
-        '
-        'maineme_chi_edu_college_mno8
-        '
-        Me.maineme_chi_edu_college_mno8.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_8BindingSource, "collenge_mno", True))
-        Me.maineme_chi_edu_college_mno8.DataSource = Me.Collengemst71BindingSource
-        Me.maineme_chi_edu_college_mno8.DisplayMember = "collenge_name"
-        Me.maineme_chi_edu_college_mno8.FormattingEnabled = True
-        Me.maineme_chi_edu_college_mno8.Location = New System.Drawing.Point(510, 19)
-        Me.maineme_chi_edu_college_mno8.Name = "maineme_chi_edu_college_mno8"
-        Me.maineme_chi_edu_college_mno8.Size = New System.Drawing.Size(100, 20)
-        Me.maineme_chi_edu_college_mno8.TabIndex = 4
-        Me.maineme_chi_edu_college_mno8.ValueMember = "collenge_name"
-        '
-        'maineme_chi_edu_high_school_mno8
-        '
-        Me.maineme_chi_edu_high_school_mno8.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_8BindingSource, "high_school_mno", True))
-        Me.maineme_chi_edu_high_school_mno8.DataSource = Me.Schoolmstme7BindingSource
-        Me.maineme_chi_edu_high_school_mno8.DisplayMember = "school_name"
-        Me.maineme_chi_edu_high_school_mno8.FormattingEnabled = True
-        Me.maineme_chi_edu_high_school_mno8.Location = New System.Drawing.Point(400, 19)
-        Me.maineme_chi_edu_high_school_mno8.Name = "maineme_chi_edu_high_school_mno8"
-        Me.maineme_chi_edu_high_school_mno8.Size = New System.Drawing.Size(100, 20)
-        Me.maineme_chi_edu_high_school_mno8.TabIndex = 5
-        Me.maineme_chi_edu_high_school_mno8.ValueMember = "school_name"
-        '
-        'maineme_chi_edu_mid_school_mno8
-        '
-        Me.maineme_chi_edu_mid_school_mno8.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_8BindingSource, "mid_school_mno", True))
-        Me.maineme_chi_edu_mid_school_mno8.DataSource = Me.Schoolmstme71BindingSource
-        Me.maineme_chi_edu_mid_school_mno8.DisplayMember = "school_name"
-        Me.maineme_chi_edu_mid_school_mno8.FormattingEnabled = True
-        Me.maineme_chi_edu_mid_school_mno8.Location = New System.Drawing.Point(290, 19)
-        Me.maineme_chi_edu_mid_school_mno8.Name = "maineme_chi_edu_mid_school_mno8"
-        Me.maineme_chi_edu_mid_school_mno8.Size = New System.Drawing.Size(100, 20)
-        Me.maineme_chi_edu_mid_school_mno8.TabIndex = 6
-        Me.maineme_chi_edu_mid_school_mno8.ValueMember = "school_name"
-        '
-        'maineme_chi_edu_ele_school_mno8
-        '
-        Me.maineme_chi_edu_ele_school_mno8.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_8BindingSource, "ele_school_mno", True))
-        Me.maineme_chi_edu_ele_school_mno8.DataSource = Me.Schoolmstme72BindingSource
-        Me.maineme_chi_edu_ele_school_mno8.DisplayMember = "school_name"
-        Me.maineme_chi_edu_ele_school_mno8.FormattingEnabled = True
-        Me.maineme_chi_edu_ele_school_mno8.Location = New System.Drawing.Point(180, 19)
-        Me.maineme_chi_edu_ele_school_mno8.Name = "maineme_chi_edu_ele_school_mno8"
-        Me.maineme_chi_edu_ele_school_mno8.Size = New System.Drawing.Size(100, 20)
-        Me.maineme_chi_edu_ele_school_mno8.TabIndex = 7
-        Me.maineme_chi_edu_ele_school_mno8.ValueMember = "school_name"
-        '
-        'maineme_chi_edu_kind_school_mno8
-        '
-        Me.maineme_chi_edu_kind_school_mno8.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_8BindingSource, "kind_school_mno", True))
-        Me.maineme_chi_edu_kind_school_mno8.DataSource = Me.Schoolmstme73BindingSource
-        Me.maineme_chi_edu_kind_school_mno8.DisplayMember = "school_name"
-        Me.maineme_chi_edu_kind_school_mno8.FormattingEnabled = True
-        Me.maineme_chi_edu_kind_school_mno8.Location = New System.Drawing.Point(70, 19)
-        Me.maineme_chi_edu_kind_school_mno8.Name = "maineme_chi_edu_kind_school_mno8"
-        Me.maineme_chi_edu_kind_school_mno8.Size = New System.Drawing.Size(100, 20)
-        Me.maineme_chi_edu_kind_school_mno8.TabIndex = 8
-        Me.maineme_chi_edu_kind_school_mno8.ValueMember = "school_name"
-        '
-        'maineme_chi_edu_school_type_label8
-        '
-        Me.maineme_chi_edu_school_type_label8.AutoSize = True
-        Me.maineme_chi_edu_school_type_label8.Location = New System.Drawing.Point(5, 24)
-        Me.maineme_chi_edu_school_type_label8.Name = "maineme_chi_edu_school_type_label8"
-        Me.maineme_chi_edu_school_type_label8.Size = New System.Drawing.Size(60, 12)
-        Me.maineme_chi_edu_school_type_label8.TabIndex = 9
-        Me.maineme_chi_edu_school_type_label8.Text = "学校種別"
-        '
-        'maineme_chi_edu_college_label8
-        '
-        Me.maineme_chi_edu_college_label8.AutoSize = True
-        Me.maineme_chi_edu_college_label8.Location = New System.Drawing.Point(510, 3)
-        Me.maineme_chi_edu_college_label8.Name = "maineme_chi_edu_college_label8"
-        Me.maineme_chi_edu_college_label8.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_college_label8.TabIndex = 10
-        Me.maineme_chi_edu_college_label8.Text = "大学"
-        '
-        'maineme_chi_edu_high_school_label8
-        '
-        Me.maineme_chi_edu_high_school_label8.AutoSize = True
-        Me.maineme_chi_edu_high_school_label8.Location = New System.Drawing.Point(400, 3)
-        Me.maineme_chi_edu_high_school_label8.Name = "maineme_chi_edu_high_school_label8"
-        Me.maineme_chi_edu_high_school_label8.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_high_school_label8.TabIndex = 11
-        Me.maineme_chi_edu_high_school_label8.Text = "高校"
-        '
-        'maineme_chi_edu_mid_school_label8
-        '
-        Me.maineme_chi_edu_mid_school_label8.AutoSize = True
-        Me.maineme_chi_edu_mid_school_label8.Location = New System.Drawing.Point(290, 3)
-        Me.maineme_chi_edu_mid_school_label8.Name = "maineme_chi_edu_mid_school_label8"
-        Me.maineme_chi_edu_mid_school_label8.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_mid_school_label8.TabIndex = 12
-        Me.maineme_chi_edu_mid_school_label8.Text = "中学校"
-        '
-        'maineme_chi_edu_ele_school_label8
-        '
-        Me.maineme_chi_edu_ele_school_label8.AutoSize = True
-        Me.maineme_chi_edu_ele_school_label8.Location = New System.Drawing.Point(180, 3)
-        Me.maineme_chi_edu_ele_school_label8.Name = "maineme_chi_edu_ele_school_label8"
-        Me.maineme_chi_edu_ele_school_label8.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_ele_school_label8.TabIndex = 13
-        Me.maineme_chi_edu_ele_school_label8.Text = "小学校"
-        '
-        'maineme_chi_edu_kind_school_label8
-        '
-        Me.maineme_chi_edu_kind_school_label8.AutoSize = True
-        Me.maineme_chi_edu_kind_school_label8.Location = New System.Drawing.Point(70, 3)
-        Me.maineme_chi_edu_kind_school_label8.Name = "maineme_chi_edu_kind_school_label8"
-        Me.maineme_chi_edu_kind_school_label8.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_kind_school_label8.TabIndex = 14
-        Me.maineme_chi_edu_kind_school_label8.Text = "幼稚園"
-        '
-        'maineme_chi_edu_all_val_panel8
-        '
-        Me.maineme_chi_edu_all_val_panel8.Controls.Add(Me.maineme_chi_edu_all_vals_label8)
-        Me.maineme_chi_edu_all_val_panel8.Controls.Add(Me.maineme_chi_edu_all_upval_label8)
-        Me.maineme_chi_edu_all_val_panel8.Location = New System.Drawing.Point(851, 74)
-        Me.maineme_chi_edu_all_val_panel8.Name = "maineme_chi_edu_all_val_panel8"
-        Me.maineme_chi_edu_all_val_panel8.Size = New System.Drawing.Size(97, 46)
-        Me.maineme_chi_edu_all_val_panel8.TabIndex = 11
-        '
-        'maineme_chi_edu_all_vals_label8
-        '
-        Me.maineme_chi_edu_all_vals_label8.AutoSize = True
-        Me.maineme_chi_edu_all_vals_label8.Location = New System.Drawing.Point(3, 3)
-        Me.maineme_chi_edu_all_vals_label8.Name = "maineme_chi_edu_all_vals_label8"
-        Me.maineme_chi_edu_all_vals_label8.Size = New System.Drawing.Size(60, 12)
-        Me.maineme_chi_edu_all_vals_label8.TabIndex = 0
-        Me.maineme_chi_edu_all_vals_label8.Text = "合計金額"
-        '
-        'maineme_chi_edu_all_upval_label8
-        '
-        Me.maineme_chi_edu_all_upval_label8.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_8BindingSource, "upall_val", True))
-        Me.maineme_chi_edu_all_upval_label8.Location = New System.Drawing.Point(3, 30)
-        Me.maineme_chi_edu_all_upval_label8.Name = "maineme_chi_edu_all_upval_label8"
-        Me.maineme_chi_edu_all_upval_label8.Size = New System.Drawing.Size(80, 12)
-        Me.maineme_chi_edu_all_upval_label8.TabIndex = 1
-        '
-        'maineme_chi_edu7
-        '
-        Me.maineme_chi_edu7.Controls.Add(Me.maineme_chi_edu_grade_label7)
-        Me.maineme_chi_edu7.Controls.Add(Me.maineme_chi_edu_year_label7)
-        Me.maineme_chi_edu7.Controls.Add(Me.maineme_chi_edu_year_text7)
-        Me.maineme_chi_edu7.Controls.Add(Me.maineme_chi_edu_status_label7)
-        Me.maineme_chi_edu7.Controls.Add(Me.maineme_chi_edu_status_combo7)
-        Me.maineme_chi_edu7.Controls.Add(Me.maineme_chi_edu_fs_age_label7)
-        Me.maineme_chi_edu7.Controls.Add(Me.maineme_chi_edu_age_label7)
-        Me.maineme_chi_edu7.Controls.Add(Me.maineme_chi_edu_fsno_label7)
-        Me.maineme_chi_edu7.Controls.Add(Me.maineme_chi_edu_fsno_text7)
-        Me.maineme_chi_edu7.Controls.Add(Me.maineme_chi_edu_school_val_panel7)
-        Me.maineme_chi_edu7.Controls.Add(Me.maineme_chi_edu_school_type_panel7)
-        Me.maineme_chi_edu7.Controls.Add(Me.maineme_chi_edu_all_val_panel7)
-        Me.maineme_chi_edu7.Location = New System.Drawing.Point(6, 166)
-        Me.maineme_chi_edu7.Name = "maineme_chi_edu7"
-        Me.maineme_chi_edu7.Size = New System.Drawing.Size(957, 124)
-        Me.maineme_chi_edu7.TabIndex = 3
-        '
-        'maineme_chi_edu_grade_label7
-        '
-        Me.maineme_chi_edu_grade_label7.AutoSize = True
-        Me.maineme_chi_edu_grade_label7.Location = New System.Drawing.Point(413, 8)
-        Me.maineme_chi_edu_grade_label7.Name = "maineme_chi_edu_grade_label7"
-        Me.maineme_chi_edu_grade_label7.Size = New System.Drawing.Size(30, 12)
-        Me.maineme_chi_edu_grade_label7.TabIndex = 0
-        Me.maineme_chi_edu_grade_label7.Text = "年生"
-        '
-        'maineme_chi_edu_year_label7
-        '
-        Me.maineme_chi_edu_year_label7.AutoSize = True
-        Me.maineme_chi_edu_year_label7.Location = New System.Drawing.Point(351, 8)
-        Me.maineme_chi_edu_year_label7.Name = "maineme_chi_edu_year_label7"
-        Me.maineme_chi_edu_year_label7.Size = New System.Drawing.Size(30, 12)
-        Me.maineme_chi_edu_year_label7.TabIndex = 1
-        Me.maineme_chi_edu_year_label7.Text = "学年"
-        '
-        'maineme_chi_edu_year_text7
-        '
-        Me.maineme_chi_edu_year_text7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_7BindingSource, "sch_status_grade", True))
-        Me.maineme_chi_edu_year_text7.Location = New System.Drawing.Point(387, 8)
-        Me.maineme_chi_edu_year_text7.Name = "maineme_chi_edu_year_text7"
-        Me.maineme_chi_edu_year_text7.Size = New System.Drawing.Size(20, 12)
-        Me.maineme_chi_edu_year_text7.TabIndex = 2
-        '
-        'maineme_chi_edu_status_label7
-        '
-        Me.maineme_chi_edu_status_label7.AutoSize = True
-        Me.maineme_chi_edu_status_label7.Location = New System.Drawing.Point(229, 8)
-        Me.maineme_chi_edu_status_label7.Name = "maineme_chi_edu_status_label7"
-        Me.maineme_chi_edu_status_label7.Size = New System.Drawing.Size(50, 12)
-        Me.maineme_chi_edu_status_label7.TabIndex = 3
-        Me.maineme_chi_edu_status_label7.Text = "就学状況"
-        '
-        'maineme_chi_edu_status_combo7
-        '
-        Me.maineme_chi_edu_status_combo7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_7BindingSource, "sch_status_mno", True))
-        Me.maineme_chi_edu_status_combo7.Location = New System.Drawing.Point(285, 8)
-        Me.maineme_chi_edu_status_combo7.Name = "maineme_chi_edu_status_combo7"
-        Me.maineme_chi_edu_status_combo7.Size = New System.Drawing.Size(60, 12)
-        Me.maineme_chi_edu_status_combo7.TabIndex = 4
-        '
-        'maineme_chi_edu_fs_age_label7
-        '
-        Me.maineme_chi_edu_fs_age_label7.AutoSize = True
-        Me.maineme_chi_edu_fs_age_label7.Location = New System.Drawing.Point(183, 8)
-        Me.maineme_chi_edu_fs_age_label7.Name = "maineme_chi_edu_fs_age_label7"
-        Me.maineme_chi_edu_fs_age_label7.Size = New System.Drawing.Size(40, 12)
-        Me.maineme_chi_edu_fs_age_label7.TabIndex = 5
-        '
-        'maineme_chi_edu_age_label7
-        '
-        Me.maineme_chi_edu_age_label7.AutoSize = True
-        Me.maineme_chi_edu_age_label7.Location = New System.Drawing.Point(147, 8)
-        Me.maineme_chi_edu_age_label7.Name = "maineme_chi_edu_age_label7"
-        Me.maineme_chi_edu_age_label7.Size = New System.Drawing.Size(30, 12)
-        Me.maineme_chi_edu_age_label7.TabIndex = 6
-        Me.maineme_chi_edu_age_label7.Text = "年齢"
-        '
-        'maineme_chi_edu_fsno_label7
-        '
-        Me.maineme_chi_edu_fsno_label7.AutoSize = True
-        Me.maineme_chi_edu_fsno_label7.Location = New System.Drawing.Point(5, 8)
-        Me.maineme_chi_edu_fsno_label7.Name = "maineme_chi_edu_fsno_label7"
-        Me.maineme_chi_edu_fsno_label7.Size = New System.Drawing.Size(40, 12)
-        Me.maineme_chi_edu_fsno_label7.TabIndex = 7
-        Me.maineme_chi_edu_fsno_label7.Text = "お子様"
-        '
-        'maineme_chi_edu_fsno_text7
-        '
-        Me.maineme_chi_edu_fsno_text7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_7BindingSource, "child_edu_fs_no", True))
-        Me.maineme_chi_edu_fsno_text7.Location = New System.Drawing.Point(51, 8)
-        Me.maineme_chi_edu_fsno_text7.Name = "maineme_chi_edu_fsno_text7"
-        Me.maineme_chi_edu_fsno_text7.Size = New System.Drawing.Size(90, 12)
-        Me.maineme_chi_edu_fsno_text7.TabIndex = 8
-        '
-        'maineme_chi_edu_school_val_panel7
-        '
-        Me.maineme_chi_edu_school_val_panel7.Controls.Add(Me.maineme_chi_edu_mid_school_val7)
-        Me.maineme_chi_edu_school_val_panel7.Controls.Add(Me.maineme_chi_edu_kind_school_val7)
-        Me.maineme_chi_edu_school_val_panel7.Controls.Add(Me.maineme_chi_edu_colleges_val_label7)
-        Me.maineme_chi_edu_school_val_panel7.Controls.Add(Me.maineme_chi_edu_college_val_det_btn7)
-        Me.maineme_chi_edu_school_val_panel7.Controls.Add(Me.maineme_chi_edu_college_val_label7)
-        Me.maineme_chi_edu_school_val_panel7.Controls.Add(Me.maineme_chi_edu_high_val_det_btn7)
-        Me.maineme_chi_edu_school_val_panel7.Controls.Add(Me.maineme_chi_edu_high_val_label7)
-        Me.maineme_chi_edu_school_val_panel7.Controls.Add(Me.maineme_chi_edu_mid_val_det_btn7)
-        Me.maineme_chi_edu_school_val_panel7.Controls.Add(Me.maineme_chi_edu_mid_val_label7)
-        Me.maineme_chi_edu_school_val_panel7.Controls.Add(Me.maineme_chi_edu_ele_val_det_btn7)
-        Me.maineme_chi_edu_school_val_panel7.Controls.Add(Me.maineme_chi_edu_ele_val_label7)
-        Me.maineme_chi_edu_school_val_panel7.Controls.Add(Me.maineme_chi_edu_kind_val_det_btn7)
-        Me.maineme_chi_edu_school_val_panel7.Controls.Add(Me.maineme_chi_edu_kind_val_label7)
-        Me.maineme_chi_edu_school_val_panel7.Controls.Add(Me.maineme_chi_edu_school_val_label7)
-        Me.maineme_chi_edu_school_val_panel7.Controls.Add(Me.maineme_chi_edu_all_val_label7)
-        Me.maineme_chi_edu_school_val_panel7.Controls.Add(Me.maineme_chi_edu_ele_school_val7)
-        Me.maineme_chi_edu_school_val_panel7.Controls.Add(Me.maineme_chi_edu_high_school_val7)
-        Me.maineme_chi_edu_school_val_panel7.Controls.Add(Me.maineme_chi_edu_college_school_val7)
-        Me.maineme_chi_edu_school_val_panel7.Controls.Add(Me.maineme_chi_edu_school_test_val_btn7)
-        Me.maineme_chi_edu_school_val_panel7.Location = New System.Drawing.Point(3, 74)
-        Me.maineme_chi_edu_school_val_panel7.Name = "maineme_chi_edu_school_val_panel7"
-        Me.maineme_chi_edu_school_val_panel7.Size = New System.Drawing.Size(845, 46)
-        Me.maineme_chi_edu_school_val_panel7.TabIndex = 9
-        '
-        'maineme_chi_edu_mid_school_val7
-        '
-        Me.maineme_chi_edu_mid_school_val7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_7BindingSource, "mid_school_val", True))
-        Me.maineme_chi_edu_mid_school_val7.Location = New System.Drawing.Point(290, 19)
-        Me.maineme_chi_edu_mid_school_val7.Name = "maineme_chi_edu_mid_school_val7"
-        Me.maineme_chi_edu_mid_school_val7.Size = New System.Drawing.Size(58, 19)
-        Me.maineme_chi_edu_mid_school_val7.TabIndex = 0
-        '
-        'maineme_chi_edu_kind_school_val7
-        '
-        Me.maineme_chi_edu_kind_school_val7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_7BindingSource, "kind_school_val", True))
-        Me.maineme_chi_edu_kind_school_val7.Location = New System.Drawing.Point(70, 19)
-        Me.maineme_chi_edu_kind_school_val7.Name = "maineme_chi_edu_kind_school_val7"
-        Me.maineme_chi_edu_kind_school_val7.Size = New System.Drawing.Size(58, 19)
-        Me.maineme_chi_edu_kind_school_val7.TabIndex = 1
-        '
-        'maineme_chi_edu_colleges_val_label7
-        '
-        Me.maineme_chi_edu_colleges_val_label7.AutoSize = True
-        Me.maineme_chi_edu_colleges_val_label7.Location = New System.Drawing.Point(620, 3)
-        Me.maineme_chi_edu_colleges_val_label7.Name = "maineme_chi_edu_colleges_val_label7"
-        Me.maineme_chi_edu_colleges_val_label7.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_colleges_val_label7.TabIndex = 2
-        Me.maineme_chi_edu_colleges_val_label7.Text = "大学等"
-        '
-        'maineme_chi_edu_college_val_det_btn7
-        '
-        Me.maineme_chi_edu_college_val_det_btn7.Location = New System.Drawing.Point(570, 18)
-        Me.maineme_chi_edu_college_val_det_btn7.Name = "maineme_chi_edu_college_val_det_btn7"
-        Me.maineme_chi_edu_college_val_det_btn7.Size = New System.Drawing.Size(40, 21)
-        Me.maineme_chi_edu_college_val_det_btn7.TabIndex = 3
-        Me.maineme_chi_edu_college_val_det_btn7.Text = "詳細"
-        Me.maineme_chi_edu_college_val_det_btn7.UseVisualStyleBackColor = True
-        '
-        'maineme_chi_edu_college_val_label7
-        '
-        Me.maineme_chi_edu_college_val_label7.AutoSize = True
-        Me.maineme_chi_edu_college_val_label7.Location = New System.Drawing.Point(510, 3)
-        Me.maineme_chi_edu_college_val_label7.Name = "maineme_chi_edu_college_val_label7"
-        Me.maineme_chi_edu_college_val_label7.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_college_val_label7.TabIndex = 4
-        Me.maineme_chi_edu_college_val_label7.Text = "大学"
-        '
-        'maineme_chi_edu_high_val_det_btn7
-        '
-        Me.maineme_chi_edu_high_val_det_btn7.Location = New System.Drawing.Point(460, 18)
-        Me.maineme_chi_edu_high_val_det_btn7.Name = "maineme_chi_edu_high_val_det_btn7"
-        Me.maineme_chi_edu_high_val_det_btn7.Size = New System.Drawing.Size(40, 21)
-        Me.maineme_chi_edu_high_val_det_btn7.TabIndex = 5
-        Me.maineme_chi_edu_high_val_det_btn7.Text = "詳細"
-        Me.maineme_chi_edu_high_val_det_btn7.UseVisualStyleBackColor = True
-        '
-        'maineme_chi_edu_high_val_label7
-        '
-        Me.maineme_chi_edu_high_val_label7.AutoSize = True
-        Me.maineme_chi_edu_high_val_label7.Location = New System.Drawing.Point(400, 3)
-        Me.maineme_chi_edu_high_val_label7.Name = "maineme_chi_edu_high_val_label7"
-        Me.maineme_chi_edu_high_val_label7.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_high_val_label7.TabIndex = 6
-        Me.maineme_chi_edu_high_val_label7.Text = "高校"
-        '
-        'maineme_chi_edu_mid_val_det_btn7
-        '
-        Me.maineme_chi_edu_mid_val_det_btn7.Location = New System.Drawing.Point(350, 18)
-        Me.maineme_chi_edu_mid_val_det_btn7.Name = "maineme_chi_edu_mid_val_det_btn7"
-        Me.maineme_chi_edu_mid_val_det_btn7.Size = New System.Drawing.Size(40, 21)
-        Me.maineme_chi_edu_mid_val_det_btn7.TabIndex = 7
-        Me.maineme_chi_edu_mid_val_det_btn7.Text = "詳細"
-        Me.maineme_chi_edu_mid_val_det_btn7.UseVisualStyleBackColor = True
-        '
-        'maineme_chi_edu_mid_val_label7
-        '
-        Me.maineme_chi_edu_mid_val_label7.AutoSize = True
-        Me.maineme_chi_edu_mid_val_label7.Location = New System.Drawing.Point(290, 3)
-        Me.maineme_chi_edu_mid_val_label7.Name = "maineme_chi_edu_mid_val_label7"
-        Me.maineme_chi_edu_mid_val_label7.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_mid_val_label7.TabIndex = 8
-        Me.maineme_chi_edu_mid_val_label7.Text = "中学校"
-        '
-        'maineme_chi_edu_ele_val_det_btn7
-        '
-        Me.maineme_chi_edu_ele_val_det_btn7.Location = New System.Drawing.Point(240, 18)
-        Me.maineme_chi_edu_ele_val_det_btn7.Name = "maineme_chi_edu_ele_val_det_btn7"
-        Me.maineme_chi_edu_ele_val_det_btn7.Size = New System.Drawing.Size(40, 21)
-        Me.maineme_chi_edu_ele_val_det_btn7.TabIndex = 9
-        Me.maineme_chi_edu_ele_val_det_btn7.Text = "詳細"
-        Me.maineme_chi_edu_ele_val_det_btn7.UseVisualStyleBackColor = True
-        '
-        'maineme_chi_edu_ele_val_label7
-        '
-        Me.maineme_chi_edu_ele_val_label7.AutoSize = True
-        Me.maineme_chi_edu_ele_val_label7.Location = New System.Drawing.Point(180, 3)
-        Me.maineme_chi_edu_ele_val_label7.Name = "maineme_chi_edu_ele_val_label7"
-        Me.maineme_chi_edu_ele_val_label7.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_ele_val_label7.TabIndex = 10
-        Me.maineme_chi_edu_ele_val_label7.Text = "小学校"
-        '
-        'maineme_chi_edu_kind_val_det_btn7
-        '
-        Me.maineme_chi_edu_kind_val_det_btn7.Location = New System.Drawing.Point(130, 18)
-        Me.maineme_chi_edu_kind_val_det_btn7.Name = "maineme_chi_edu_kind_val_det_btn7"
-        Me.maineme_chi_edu_kind_val_det_btn7.Size = New System.Drawing.Size(40, 21)
-        Me.maineme_chi_edu_kind_val_det_btn7.TabIndex = 11
-        Me.maineme_chi_edu_kind_val_det_btn7.Text = "詳細"
-        Me.maineme_chi_edu_kind_val_det_btn7.UseVisualStyleBackColor = True
-        '
-        'maineme_chi_edu_kind_val_label7
-        '
-        Me.maineme_chi_edu_kind_val_label7.AutoSize = True
-        Me.maineme_chi_edu_kind_val_label7.Location = New System.Drawing.Point(70, 3)
-        Me.maineme_chi_edu_kind_val_label7.Name = "maineme_chi_edu_kind_val_label7"
-        Me.maineme_chi_edu_kind_val_label7.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_kind_val_label7.TabIndex = 12
-        Me.maineme_chi_edu_kind_val_label7.Text = "幼稚園"
-        '
-        'maineme_chi_edu_school_val_label7
-        '
-        Me.maineme_chi_edu_school_val_label7.AutoSize = True
-        Me.maineme_chi_edu_school_val_label7.Location = New System.Drawing.Point(5, 24)
-        Me.maineme_chi_edu_school_val_label7.Name = "maineme_chi_edu_school_val_label7"
-        Me.maineme_chi_edu_school_val_label7.Size = New System.Drawing.Size(60, 12)
-        Me.maineme_chi_edu_school_val_label7.TabIndex = 13
-        Me.maineme_chi_edu_school_val_label7.Text = "教育費"
-        '
-        'maineme_chi_edu_all_val_label7
-        '
-        Me.maineme_chi_edu_all_val_label7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_7BindingSource, "all_val", True))
-        Me.maineme_chi_edu_all_val_label7.Location = New System.Drawing.Point(3, 17)
-        Me.maineme_chi_edu_all_val_label7.Name = "maineme_chi_edu_all_val_label7"
-        Me.maineme_chi_edu_all_val_label7.Size = New System.Drawing.Size(80, 12)
-        Me.maineme_chi_edu_all_val_label7.TabIndex = 14
-        '
-        'maineme_chi_edu_ele_school_val7
-        '
-        Me.maineme_chi_edu_ele_school_val7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_7BindingSource, "ele_school_val", True))
-        Me.maineme_chi_edu_ele_school_val7.Location = New System.Drawing.Point(180, 19)
-        Me.maineme_chi_edu_ele_school_val7.Name = "maineme_chi_edu_ele_school_val7"
-        Me.maineme_chi_edu_ele_school_val7.Size = New System.Drawing.Size(58, 19)
-        Me.maineme_chi_edu_ele_school_val7.TabIndex = 15
-        '
-        'maineme_chi_edu_high_school_val7
-        '
-        Me.maineme_chi_edu_high_school_val7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_7BindingSource, "high_school_val", True))
-        Me.maineme_chi_edu_high_school_val7.Location = New System.Drawing.Point(400, 19)
-        Me.maineme_chi_edu_high_school_val7.Name = "maineme_chi_edu_high_school_val7"
-        Me.maineme_chi_edu_high_school_val7.Size = New System.Drawing.Size(58, 19)
-        Me.maineme_chi_edu_high_school_val7.TabIndex = 16
-        '
-        'maineme_chi_edu_college_school_val7
-        '
-        Me.maineme_chi_edu_college_school_val7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_7BindingSource, "univ_school_val", True))
-        Me.maineme_chi_edu_college_school_val7.Location = New System.Drawing.Point(510, 19)
-        Me.maineme_chi_edu_college_school_val7.Name = "maineme_chi_edu_college_school_val7"
-        Me.maineme_chi_edu_college_school_val7.Size = New System.Drawing.Size(58, 19)
-        Me.maineme_chi_edu_college_school_val7.TabIndex = 17
-        '
-        'maineme_chi_edu_school_test_val_btn7
-        '
-        Me.maineme_chi_edu_school_test_val_btn7.Location = New System.Drawing.Point(620, 17)
-        Me.maineme_chi_edu_school_test_val_btn7.Name = "maineme_chi_edu_school_test_val_btn7"
-        Me.maineme_chi_edu_school_test_val_btn7.Size = New System.Drawing.Size(100, 23)
-        Me.maineme_chi_edu_school_test_val_btn7.TabIndex = 18
-        Me.maineme_chi_edu_school_test_val_btn7.Text = "教育費参考資料"
-        Me.maineme_chi_edu_school_test_val_btn7.UseVisualStyleBackColor = True
-        '
-        'maineme_chi_edu_school_type_panel7
-        '
-        Me.maineme_chi_edu_school_type_panel7.Controls.Add(Me.maineme_chi_edu_area_mno7)
-        Me.maineme_chi_edu_school_type_panel7.Controls.Add(Me.maineme_chi_edu_area_label7)
-        Me.maineme_chi_edu_school_type_panel7.Controls.Add(Me.maineme_chi_edu_study_mno7)
-        Me.maineme_chi_edu_school_type_panel7.Controls.Add(Me.maineme_chi_edu_colleges_label7)
-        Me.maineme_chi_edu_school_type_panel7.Controls.Add(Me.maineme_chi_edu_college_mno7)
-        Me.maineme_chi_edu_school_type_panel7.Controls.Add(Me.maineme_chi_edu_high_school_mno7)
-        Me.maineme_chi_edu_school_type_panel7.Controls.Add(Me.maineme_chi_edu_mid_school_mno7)
-        Me.maineme_chi_edu_school_type_panel7.Controls.Add(Me.maineme_chi_edu_ele_school_mno7)
-        Me.maineme_chi_edu_school_type_panel7.Controls.Add(Me.maineme_chi_edu_kind_school_mno7)
-        Me.maineme_chi_edu_school_type_panel7.Controls.Add(Me.maineme_chi_edu_school_type_label7)
-        Me.maineme_chi_edu_school_type_panel7.Controls.Add(Me.maineme_chi_edu_college_label7)
-        Me.maineme_chi_edu_school_type_panel7.Controls.Add(Me.maineme_chi_edu_high_school_label7)
-        Me.maineme_chi_edu_school_type_panel7.Controls.Add(Me.maineme_chi_edu_mid_school_label7)
-        Me.maineme_chi_edu_school_type_panel7.Controls.Add(Me.maineme_chi_edu_ele_school_label7)
-        Me.maineme_chi_edu_school_type_panel7.Controls.Add(Me.maineme_chi_edu_kind_school_label7)
-        Me.maineme_chi_edu_school_type_panel7.Location = New System.Drawing.Point(3, 26)
-        Me.maineme_chi_edu_school_type_panel7.Name = "maineme_chi_edu_school_type_panel7"
-        Me.maineme_chi_edu_school_type_panel7.Size = New System.Drawing.Size(947, 46)
-        Me.maineme_chi_edu_school_type_panel7.TabIndex = 10
-        '
-        'maineme_chi_edu_area_mno7
-        '
-        Me.maineme_chi_edu_area_mno7.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_7BindingSource, "area_mno", True))
-        Me.maineme_chi_edu_area_mno7.DataSource = Me.Areamst61BindingSource
-        Me.maineme_chi_edu_area_mno7.DisplayMember = "area_name"
-        Me.maineme_chi_edu_area_mno7.FormattingEnabled = True
-        Me.maineme_chi_edu_area_mno7.Location = New System.Drawing.Point(730, 19)
-        Me.maineme_chi_edu_area_mno7.Name = "maineme_chi_edu_area_mno7"
-        Me.maineme_chi_edu_area_mno7.Size = New System.Drawing.Size(100, 20)
-        Me.maineme_chi_edu_area_mno7.TabIndex = 0
-        Me.maineme_chi_edu_area_mno7.ValueMember = "area_name"
-        '
-        'maineme_chi_edu_area_label7
-        '
-        Me.maineme_chi_edu_area_label7.AutoSize = True
-        Me.maineme_chi_edu_area_label7.Location = New System.Drawing.Point(730, 3)
-        Me.maineme_chi_edu_area_label7.Name = "maineme_chi_edu_area_label7"
-        Me.maineme_chi_edu_area_label7.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_area_label7.TabIndex = 1
-        Me.maineme_chi_edu_area_label7.Text = "住まい"
-        '
-        'maineme_chi_edu_study_mno7
-        '
-        Me.maineme_chi_edu_study_mno7.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_7BindingSource, "study_mno", True))
-        Me.maineme_chi_edu_study_mno7.DataSource = Me.Studymst61BindingSource
-        Me.maineme_chi_edu_study_mno7.DisplayMember = "study_name"
-        Me.maineme_chi_edu_study_mno7.FormattingEnabled = True
-        Me.maineme_chi_edu_study_mno7.Location = New System.Drawing.Point(620, 19)
-        Me.maineme_chi_edu_study_mno7.Name = "maineme_chi_edu_study_mno7"
-        Me.maineme_chi_edu_study_mno7.Size = New System.Drawing.Size(100, 20)
-        Me.maineme_chi_edu_study_mno7.TabIndex = 2
-        Me.maineme_chi_edu_study_mno7.ValueMember = "study_name"
-        '
-        'maineme_chi_edu_colleges_label7
-        '
-        Me.maineme_chi_edu_colleges_label7.AutoSize = True
-        Me.maineme_chi_edu_colleges_label7.Location = New System.Drawing.Point(620, 3)
-        Me.maineme_chi_edu_colleges_label7.Name = "maineme_chi_edu_colleges_label7"
-        Me.maineme_chi_edu_colleges_label7.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_colleges_label7.TabIndex = 3
-        Me.maineme_chi_edu_colleges_label7.Text = "学部"
-        '
-        'maineme_chi_edu_college_mno7
-        '
-        Me.maineme_chi_edu_college_mno7.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_7BindingSource, "collenge_mno", True))
-        Me.maineme_chi_edu_college_mno7.DataSource = Me.Collengemst61BindingSource
-        Me.maineme_chi_edu_college_mno7.DisplayMember = "collenge_name"
-        Me.maineme_chi_edu_college_mno7.FormattingEnabled = True
-        Me.maineme_chi_edu_college_mno7.Location = New System.Drawing.Point(510, 19)
-        Me.maineme_chi_edu_college_mno7.Name = "maineme_chi_edu_college_mno7"
-        Me.maineme_chi_edu_college_mno7.Size = New System.Drawing.Size(100, 20)
-        Me.maineme_chi_edu_college_mno7.TabIndex = 4
-        Me.maineme_chi_edu_college_mno7.ValueMember = "collenge_name"
-        '
-        'maineme_chi_edu_high_school_mno7
-        '
-        Me.maineme_chi_edu_high_school_mno7.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_7BindingSource, "high_school_mno", True))
-        Me.maineme_chi_edu_high_school_mno7.DataSource = Me.Schoolmstme6BindingSource
-        Me.maineme_chi_edu_high_school_mno7.DisplayMember = "school_name"
-        Me.maineme_chi_edu_high_school_mno7.FormattingEnabled = True
-        Me.maineme_chi_edu_high_school_mno7.Location = New System.Drawing.Point(400, 19)
-        Me.maineme_chi_edu_high_school_mno7.Name = "maineme_chi_edu_high_school_mno7"
-        Me.maineme_chi_edu_high_school_mno7.Size = New System.Drawing.Size(100, 20)
-        Me.maineme_chi_edu_high_school_mno7.TabIndex = 5
-        Me.maineme_chi_edu_high_school_mno7.ValueMember = "school_name"
-        '
-        'maineme_chi_edu_mid_school_mno7
-        '
-        Me.maineme_chi_edu_mid_school_mno7.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_7BindingSource, "mid_school_mno", True))
-        Me.maineme_chi_edu_mid_school_mno7.DataSource = Me.Schoolmstme61BindingSource
-        Me.maineme_chi_edu_mid_school_mno7.DisplayMember = "school_name"
-        Me.maineme_chi_edu_mid_school_mno7.FormattingEnabled = True
-        Me.maineme_chi_edu_mid_school_mno7.Location = New System.Drawing.Point(290, 19)
-        Me.maineme_chi_edu_mid_school_mno7.Name = "maineme_chi_edu_mid_school_mno7"
-        Me.maineme_chi_edu_mid_school_mno7.Size = New System.Drawing.Size(100, 20)
-        Me.maineme_chi_edu_mid_school_mno7.TabIndex = 6
-        Me.maineme_chi_edu_mid_school_mno7.ValueMember = "school_name"
-        '
-        'maineme_chi_edu_ele_school_mno7
-        '
-        Me.maineme_chi_edu_ele_school_mno7.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_7BindingSource, "ele_school_mno", True))
-        Me.maineme_chi_edu_ele_school_mno7.DataSource = Me.Schoolmstme62BindingSource
-        Me.maineme_chi_edu_ele_school_mno7.DisplayMember = "school_name"
-        Me.maineme_chi_edu_ele_school_mno7.FormattingEnabled = True
-        Me.maineme_chi_edu_ele_school_mno7.Location = New System.Drawing.Point(180, 19)
-        Me.maineme_chi_edu_ele_school_mno7.Name = "maineme_chi_edu_ele_school_mno7"
-        Me.maineme_chi_edu_ele_school_mno7.Size = New System.Drawing.Size(100, 20)
-        Me.maineme_chi_edu_ele_school_mno7.TabIndex = 7
-        Me.maineme_chi_edu_ele_school_mno7.ValueMember = "school_name"
-        '
-        'maineme_chi_edu_kind_school_mno7
-        '
-        Me.maineme_chi_edu_kind_school_mno7.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_7BindingSource, "kind_school_mno", True))
-        Me.maineme_chi_edu_kind_school_mno7.DataSource = Me.Schoolmstme63BindingSource
-        Me.maineme_chi_edu_kind_school_mno7.DisplayMember = "school_name"
-        Me.maineme_chi_edu_kind_school_mno7.FormattingEnabled = True
-        Me.maineme_chi_edu_kind_school_mno7.Location = New System.Drawing.Point(70, 19)
-        Me.maineme_chi_edu_kind_school_mno7.Name = "maineme_chi_edu_kind_school_mno7"
-        Me.maineme_chi_edu_kind_school_mno7.Size = New System.Drawing.Size(100, 20)
-        Me.maineme_chi_edu_kind_school_mno7.TabIndex = 8
-        Me.maineme_chi_edu_kind_school_mno7.ValueMember = "school_name"
-        '
-        'maineme_chi_edu_school_type_label7
-        '
-        Me.maineme_chi_edu_school_type_label7.AutoSize = True
-        Me.maineme_chi_edu_school_type_label7.Location = New System.Drawing.Point(5, 24)
-        Me.maineme_chi_edu_school_type_label7.Name = "maineme_chi_edu_school_type_label7"
-        Me.maineme_chi_edu_school_type_label7.Size = New System.Drawing.Size(60, 12)
-        Me.maineme_chi_edu_school_type_label7.TabIndex = 9
-        Me.maineme_chi_edu_school_type_label7.Text = "学校種別"
-        '
-        'maineme_chi_edu_college_label7
-        '
-        Me.maineme_chi_edu_college_label7.AutoSize = True
-        Me.maineme_chi_edu_college_label7.Location = New System.Drawing.Point(510, 3)
-        Me.maineme_chi_edu_college_label7.Name = "maineme_chi_edu_college_label7"
-        Me.maineme_chi_edu_college_label7.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_college_label7.TabIndex = 10
-        Me.maineme_chi_edu_college_label7.Text = "大学"
-        '
-        'maineme_chi_edu_high_school_label7
-        '
-        Me.maineme_chi_edu_high_school_label7.AutoSize = True
-        Me.maineme_chi_edu_high_school_label7.Location = New System.Drawing.Point(400, 3)
-        Me.maineme_chi_edu_high_school_label7.Name = "maineme_chi_edu_high_school_label7"
-        Me.maineme_chi_edu_high_school_label7.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_high_school_label7.TabIndex = 11
-        Me.maineme_chi_edu_high_school_label7.Text = "高校"
-        '
-        'maineme_chi_edu_mid_school_label7
-        '
-        Me.maineme_chi_edu_mid_school_label7.AutoSize = True
-        Me.maineme_chi_edu_mid_school_label7.Location = New System.Drawing.Point(290, 3)
-        Me.maineme_chi_edu_mid_school_label7.Name = "maineme_chi_edu_mid_school_label7"
-        Me.maineme_chi_edu_mid_school_label7.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_mid_school_label7.TabIndex = 12
-        Me.maineme_chi_edu_mid_school_label7.Text = "中学校"
-        '
-        'maineme_chi_edu_ele_school_label7
-        '
-        Me.maineme_chi_edu_ele_school_label7.AutoSize = True
-        Me.maineme_chi_edu_ele_school_label7.Location = New System.Drawing.Point(180, 3)
-        Me.maineme_chi_edu_ele_school_label7.Name = "maineme_chi_edu_ele_school_label7"
-        Me.maineme_chi_edu_ele_school_label7.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_ele_school_label7.TabIndex = 13
-        Me.maineme_chi_edu_ele_school_label7.Text = "小学校"
-        '
-        'maineme_chi_edu_kind_school_label7
-        '
-        Me.maineme_chi_edu_kind_school_label7.AutoSize = True
-        Me.maineme_chi_edu_kind_school_label7.Location = New System.Drawing.Point(70, 3)
-        Me.maineme_chi_edu_kind_school_label7.Name = "maineme_chi_edu_kind_school_label7"
-        Me.maineme_chi_edu_kind_school_label7.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_kind_school_label7.TabIndex = 14
-        Me.maineme_chi_edu_kind_school_label7.Text = "幼稚園"
-        '
-        'maineme_chi_edu_all_val_panel7
-        '
-        Me.maineme_chi_edu_all_val_panel7.Controls.Add(Me.maineme_chi_edu_all_vals_label7)
-        Me.maineme_chi_edu_all_val_panel7.Controls.Add(Me.maineme_chi_edu_all_upval_label7)
-        Me.maineme_chi_edu_all_val_panel7.Location = New System.Drawing.Point(851, 74)
-        Me.maineme_chi_edu_all_val_panel7.Name = "maineme_chi_edu_all_val_panel7"
-        Me.maineme_chi_edu_all_val_panel7.Size = New System.Drawing.Size(97, 46)
-        Me.maineme_chi_edu_all_val_panel7.TabIndex = 11
-        '
-        'maineme_chi_edu_all_vals_label7
-        '
-        Me.maineme_chi_edu_all_vals_label7.AutoSize = True
-        Me.maineme_chi_edu_all_vals_label7.Location = New System.Drawing.Point(3, 3)
-        Me.maineme_chi_edu_all_vals_label7.Name = "maineme_chi_edu_all_vals_label7"
-        Me.maineme_chi_edu_all_vals_label7.Size = New System.Drawing.Size(60, 12)
-        Me.maineme_chi_edu_all_vals_label7.TabIndex = 0
-        Me.maineme_chi_edu_all_vals_label7.Text = "合計金額"
-        '
-        'maineme_chi_edu_all_upval_label7
-        '
-        Me.maineme_chi_edu_all_upval_label7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_7BindingSource, "upall_val", True))
-        Me.maineme_chi_edu_all_upval_label7.Location = New System.Drawing.Point(3, 30)
-        Me.maineme_chi_edu_all_upval_label7.Name = "maineme_chi_edu_all_upval_label7"
-        Me.maineme_chi_edu_all_upval_label7.Size = New System.Drawing.Size(80, 12)
-        Me.maineme_chi_edu_all_upval_label7.TabIndex = 1
-        '
-        'maineme_chi_edu6
-        '
-        Me.maineme_chi_edu6.Controls.Add(Me.maineme_chi_edu_grade_label6)
-        Me.maineme_chi_edu6.Controls.Add(Me.maineme_chi_edu_year_label6)
-        Me.maineme_chi_edu6.Controls.Add(Me.maineme_chi_edu_year_text6)
-        Me.maineme_chi_edu6.Controls.Add(Me.maineme_chi_edu_status_label6)
-        Me.maineme_chi_edu6.Controls.Add(Me.maineme_chi_edu_status_combo6)
-        Me.maineme_chi_edu6.Controls.Add(Me.maineme_chi_edu_fs_age_label6)
-        Me.maineme_chi_edu6.Controls.Add(Me.maineme_chi_edu_age_label6)
-        Me.maineme_chi_edu6.Controls.Add(Me.maineme_chi_edu_fsno_label6)
-        Me.maineme_chi_edu6.Controls.Add(Me.maineme_chi_edu_fsno_text6)
-        Me.maineme_chi_edu6.Controls.Add(Me.maineme_chi_edu_school_val_panel6)
-        Me.maineme_chi_edu6.Controls.Add(Me.maineme_chi_edu_school_type_panel6)
-        Me.maineme_chi_edu6.Controls.Add(Me.maineme_chi_edu_all_val_panel6)
-        Me.maineme_chi_edu6.Location = New System.Drawing.Point(6, 294)
-        Me.maineme_chi_edu6.Name = "maineme_chi_edu6"
-        Me.maineme_chi_edu6.Size = New System.Drawing.Size(957, 124)
-        Me.maineme_chi_edu6.TabIndex = 4
+        'maineme_chi_edu1
+        '
+        Me.maineme_chi_edu1.Controls.Add(Me.maineme_chi_edu_grade_label1)
+        Me.maineme_chi_edu1.Controls.Add(Me.maineme_chi_edu_year_label1)
+        Me.maineme_chi_edu1.Controls.Add(Me.maineme_chi_edu_year_text1)
+        Me.maineme_chi_edu1.Controls.Add(Me.maineme_chi_edu_status_label1)
+        Me.maineme_chi_edu1.Controls.Add(Me.maineme_chi_edu_status_combo1)
+        Me.maineme_chi_edu1.Controls.Add(Me.maineme_chi_edu_fs_age_label1)
+        Me.maineme_chi_edu1.Controls.Add(Me.maineme_chi_edu_age_label1)
+        Me.maineme_chi_edu1.Controls.Add(Me.maineme_chi_edu_fsno_label1)
+        Me.maineme_chi_edu1.Controls.Add(Me.maineme_chi_edu_fsno_text1)
+        Me.maineme_chi_edu1.Controls.Add(Me.maineme_chi_edu_school_val_panel1)
+        Me.maineme_chi_edu1.Controls.Add(Me.maineme_chi_edu_school_type_panel1)
+        Me.maineme_chi_edu1.Controls.Add(Me.maineme_chi_edu_all_val_panel1)
+        Me.maineme_chi_edu1.Dock = System.Windows.Forms.DockStyle.Top
+        Me.maineme_chi_edu1.Location = New System.Drawing.Point(6, 38)
+        Me.maineme_chi_edu1.Name = "maineme_chi_edu1"
+        Me.maineme_chi_edu1.Size = New System.Drawing.Size(957, 124)
+        Me.maineme_chi_edu1.TabIndex = 2
+        '
+        'maineme_chi_edu_grade_label1
+        '
+        Me.maineme_chi_edu_grade_label1.AutoSize = True
+        Me.maineme_chi_edu_grade_label1.Location = New System.Drawing.Point(413, 8)
+        Me.maineme_chi_edu_grade_label1.Name = "maineme_chi_edu_grade_label1"
+        Me.maineme_chi_edu_grade_label1.Size = New System.Drawing.Size(30, 12)
+        Me.maineme_chi_edu_grade_label1.TabIndex = 0
+        Me.maineme_chi_edu_grade_label1.Text = "年生"
+        '
+        'maineme_chi_edu_year_label1
+        '
+        Me.maineme_chi_edu_year_label1.AutoSize = True
+        Me.maineme_chi_edu_year_label1.Location = New System.Drawing.Point(351, 8)
+        Me.maineme_chi_edu_year_label1.Name = "maineme_chi_edu_year_label1"
+        Me.maineme_chi_edu_year_label1.Size = New System.Drawing.Size(30, 12)
+        Me.maineme_chi_edu_year_label1.TabIndex = 1
+        Me.maineme_chi_edu_year_label1.Text = "学年"
+        '
+        'maineme_chi_edu_year_text1
+        '
+        Me.maineme_chi_edu_year_text1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_1BindingSource, "sch_status_grade", True))
+        Me.maineme_chi_edu_year_text1.Location = New System.Drawing.Point(387, 8)
+        Me.maineme_chi_edu_year_text1.Name = "maineme_chi_edu_year_text1"
+        Me.maineme_chi_edu_year_text1.Size = New System.Drawing.Size(20, 12)
+        Me.maineme_chi_edu_year_text1.TabIndex = 2
+        '
+        'maineme_chi_edu_status_label1
+        '
+        Me.maineme_chi_edu_status_label1.AutoSize = True
+        Me.maineme_chi_edu_status_label1.Location = New System.Drawing.Point(229, 8)
+        Me.maineme_chi_edu_status_label1.Name = "maineme_chi_edu_status_label1"
+        Me.maineme_chi_edu_status_label1.Size = New System.Drawing.Size(50, 12)
+        Me.maineme_chi_edu_status_label1.TabIndex = 3
+        Me.maineme_chi_edu_status_label1.Text = "就学状況"
+        '
+        'maineme_chi_edu_status_combo1
+        '
+        Me.maineme_chi_edu_status_combo1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_1BindingSource, "sch_status_mno", True))
+        Me.maineme_chi_edu_status_combo1.Location = New System.Drawing.Point(285, 8)
+        Me.maineme_chi_edu_status_combo1.Name = "maineme_chi_edu_status_combo1"
+        Me.maineme_chi_edu_status_combo1.Size = New System.Drawing.Size(60, 12)
+        Me.maineme_chi_edu_status_combo1.TabIndex = 4
+        '
+        'maineme_chi_edu_fs_age_label1
+        '
+        Me.maineme_chi_edu_fs_age_label1.AutoSize = True
+        Me.maineme_chi_edu_fs_age_label1.Location = New System.Drawing.Point(183, 8)
+        Me.maineme_chi_edu_fs_age_label1.Name = "maineme_chi_edu_fs_age_label1"
+        Me.maineme_chi_edu_fs_age_label1.Size = New System.Drawing.Size(40, 12)
+        Me.maineme_chi_edu_fs_age_label1.TabIndex = 5
+        '
+        'maineme_chi_edu_age_label1
+        '
+        Me.maineme_chi_edu_age_label1.AutoSize = True
+        Me.maineme_chi_edu_age_label1.Location = New System.Drawing.Point(147, 8)
+        Me.maineme_chi_edu_age_label1.Name = "maineme_chi_edu_age_label1"
+        Me.maineme_chi_edu_age_label1.Size = New System.Drawing.Size(30, 12)
+        Me.maineme_chi_edu_age_label1.TabIndex = 6
+        Me.maineme_chi_edu_age_label1.Text = "年齢"
+        '
+        'maineme_chi_edu_fsno_label1
+        '
+        Me.maineme_chi_edu_fsno_label1.AutoSize = True
+        Me.maineme_chi_edu_fsno_label1.Location = New System.Drawing.Point(5, 8)
+        Me.maineme_chi_edu_fsno_label1.Name = "maineme_chi_edu_fsno_label1"
+        Me.maineme_chi_edu_fsno_label1.Size = New System.Drawing.Size(40, 12)
+        Me.maineme_chi_edu_fsno_label1.TabIndex = 7
+        Me.maineme_chi_edu_fsno_label1.Text = "お子様"
+        '
+        'maineme_chi_edu_fsno_text1
+        '
+        Me.maineme_chi_edu_fsno_text1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_1BindingSource, "child_edu_fs_no", True))
+        Me.maineme_chi_edu_fsno_text1.Location = New System.Drawing.Point(51, 8)
+        Me.maineme_chi_edu_fsno_text1.Name = "maineme_chi_edu_fsno_text1"
+        Me.maineme_chi_edu_fsno_text1.Size = New System.Drawing.Size(90, 12)
+        Me.maineme_chi_edu_fsno_text1.TabIndex = 8
+        '
+        'maineme_chi_edu_school_val_panel1
+        '
+        Me.maineme_chi_edu_school_val_panel1.Controls.Add(Me.maineme_chi_edu_mid_school_val1)
+        Me.maineme_chi_edu_school_val_panel1.Controls.Add(Me.maineme_chi_edu_ele_school_val1)
+        Me.maineme_chi_edu_school_val_panel1.Controls.Add(Me.maineme_chi_edu_high_school_val1)
+        Me.maineme_chi_edu_school_val_panel1.Controls.Add(Me.maineme_chi_edu_college_school_val1)
+        Me.maineme_chi_edu_school_val_panel1.Controls.Add(Me.maineme_chi_edu_kind_school_val1)
+        Me.maineme_chi_edu_school_val_panel1.Controls.Add(Me.maineme_chi_edu_colleges_val_label1)
+        Me.maineme_chi_edu_school_val_panel1.Controls.Add(Me.maineme_chi_edu_college_val_det_btn1)
+        Me.maineme_chi_edu_school_val_panel1.Controls.Add(Me.maineme_chi_edu_college_val_label1)
+        Me.maineme_chi_edu_school_val_panel1.Controls.Add(Me.maineme_chi_edu_high_val_det_btn1)
+        Me.maineme_chi_edu_school_val_panel1.Controls.Add(Me.maineme_chi_edu_high_val_label1)
+        Me.maineme_chi_edu_school_val_panel1.Controls.Add(Me.maineme_chi_edu_mid_val_det_btn1)
+        Me.maineme_chi_edu_school_val_panel1.Controls.Add(Me.maineme_chi_edu_mid_val_label1)
+        Me.maineme_chi_edu_school_val_panel1.Controls.Add(Me.maineme_chi_edu_ele_val_det_btn1)
+        Me.maineme_chi_edu_school_val_panel1.Controls.Add(Me.maineme_chi_edu_ele_val_label1)
+        Me.maineme_chi_edu_school_val_panel1.Controls.Add(Me.maineme_chi_edu_kind_val_det_btn1)
+        Me.maineme_chi_edu_school_val_panel1.Controls.Add(Me.maineme_chi_edu_kind_val_label1)
+        Me.maineme_chi_edu_school_val_panel1.Controls.Add(Me.maineme_chi_edu_school_val_label1)
+        Me.maineme_chi_edu_school_val_panel1.Controls.Add(Me.maineme_chi_edu_school_test_val_btn1)
+        Me.maineme_chi_edu_school_val_panel1.Location = New System.Drawing.Point(3, 74)
+        Me.maineme_chi_edu_school_val_panel1.Name = "maineme_chi_edu_school_val_panel1"
+        Me.maineme_chi_edu_school_val_panel1.Size = New System.Drawing.Size(845, 46)
+        Me.maineme_chi_edu_school_val_panel1.TabIndex = 9
+        '
+        'maineme_chi_edu_mid_school_val1
+        '
+        Me.maineme_chi_edu_mid_school_val1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_1BindingSource, "mid_school_val", True))
+        Me.maineme_chi_edu_mid_school_val1.Location = New System.Drawing.Point(290, 19)
+        Me.maineme_chi_edu_mid_school_val1.Name = "maineme_chi_edu_mid_school_val1"
+        Me.maineme_chi_edu_mid_school_val1.Size = New System.Drawing.Size(58, 19)
+        Me.maineme_chi_edu_mid_school_val1.TabIndex = 0
+        '
+        'maineme_chi_edu_ele_school_val1
+        '
+        Me.maineme_chi_edu_ele_school_val1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_1BindingSource, "ele_school_val", True))
+        Me.maineme_chi_edu_ele_school_val1.Location = New System.Drawing.Point(180, 19)
+        Me.maineme_chi_edu_ele_school_val1.Name = "maineme_chi_edu_ele_school_val1"
+        Me.maineme_chi_edu_ele_school_val1.Size = New System.Drawing.Size(58, 19)
+        Me.maineme_chi_edu_ele_school_val1.TabIndex = 1
+        '
+        'maineme_chi_edu_high_school_val1
+        '
+        Me.maineme_chi_edu_high_school_val1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_1BindingSource, "high_school_val", True))
+        Me.maineme_chi_edu_high_school_val1.Location = New System.Drawing.Point(400, 19)
+        Me.maineme_chi_edu_high_school_val1.Name = "maineme_chi_edu_high_school_val1"
+        Me.maineme_chi_edu_high_school_val1.Size = New System.Drawing.Size(58, 19)
+        Me.maineme_chi_edu_high_school_val1.TabIndex = 2
+        '
+        'maineme_chi_edu_college_school_val1
+        '
+        Me.maineme_chi_edu_college_school_val1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_1BindingSource, "univ_school_val", True))
+        Me.maineme_chi_edu_college_school_val1.Location = New System.Drawing.Point(510, 19)
+        Me.maineme_chi_edu_college_school_val1.Name = "maineme_chi_edu_college_school_val1"
+        Me.maineme_chi_edu_college_school_val1.Size = New System.Drawing.Size(58, 19)
+        Me.maineme_chi_edu_college_school_val1.TabIndex = 3
+        '
+        'maineme_chi_edu_kind_school_val1
+        '
+        Me.maineme_chi_edu_kind_school_val1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_1BindingSource, "kind_school_val", True))
+        Me.maineme_chi_edu_kind_school_val1.Location = New System.Drawing.Point(70, 19)
+        Me.maineme_chi_edu_kind_school_val1.Name = "maineme_chi_edu_kind_school_val1"
+        Me.maineme_chi_edu_kind_school_val1.Size = New System.Drawing.Size(58, 19)
+        Me.maineme_chi_edu_kind_school_val1.TabIndex = 4
+        '
+        'maineme_chi_edu_colleges_val_label1
+        '
+        Me.maineme_chi_edu_colleges_val_label1.AutoSize = True
+        Me.maineme_chi_edu_colleges_val_label1.Location = New System.Drawing.Point(620, 3)
+        Me.maineme_chi_edu_colleges_val_label1.Name = "maineme_chi_edu_colleges_val_label1"
+        Me.maineme_chi_edu_colleges_val_label1.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_colleges_val_label1.TabIndex = 5
+        Me.maineme_chi_edu_colleges_val_label1.Text = "大学等"
+        '
+        'maineme_chi_edu_college_val_det_btn1
+        '
+        Me.maineme_chi_edu_college_val_det_btn1.Location = New System.Drawing.Point(570, 18)
+        Me.maineme_chi_edu_college_val_det_btn1.Name = "maineme_chi_edu_college_val_det_btn1"
+        Me.maineme_chi_edu_college_val_det_btn1.Size = New System.Drawing.Size(40, 21)
+        Me.maineme_chi_edu_college_val_det_btn1.TabIndex = 6
+        Me.maineme_chi_edu_college_val_det_btn1.Text = "詳細"
+        Me.maineme_chi_edu_college_val_det_btn1.UseVisualStyleBackColor = True
+        '
+        'maineme_chi_edu_college_val_label1
+        '
+        Me.maineme_chi_edu_college_val_label1.AutoSize = True
+        Me.maineme_chi_edu_college_val_label1.Location = New System.Drawing.Point(510, 3)
+        Me.maineme_chi_edu_college_val_label1.Name = "maineme_chi_edu_college_val_label1"
+        Me.maineme_chi_edu_college_val_label1.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_college_val_label1.TabIndex = 7
+        Me.maineme_chi_edu_college_val_label1.Text = "大学"
+        '
+        'maineme_chi_edu_high_val_det_btn1
+        '
+        Me.maineme_chi_edu_high_val_det_btn1.Location = New System.Drawing.Point(460, 18)
+        Me.maineme_chi_edu_high_val_det_btn1.Name = "maineme_chi_edu_high_val_det_btn1"
+        Me.maineme_chi_edu_high_val_det_btn1.Size = New System.Drawing.Size(40, 21)
+        Me.maineme_chi_edu_high_val_det_btn1.TabIndex = 8
+        Me.maineme_chi_edu_high_val_det_btn1.Text = "詳細"
+        Me.maineme_chi_edu_high_val_det_btn1.UseVisualStyleBackColor = True
+        '
+        'maineme_chi_edu_high_val_label1
+        '
+        Me.maineme_chi_edu_high_val_label1.AutoSize = True
+        Me.maineme_chi_edu_high_val_label1.Location = New System.Drawing.Point(400, 3)
+        Me.maineme_chi_edu_high_val_label1.Name = "maineme_chi_edu_high_val_label1"
+        Me.maineme_chi_edu_high_val_label1.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_high_val_label1.TabIndex = 9
+        Me.maineme_chi_edu_high_val_label1.Text = "高校"
+        '
+        'maineme_chi_edu_mid_val_det_btn1
+        '
+        Me.maineme_chi_edu_mid_val_det_btn1.Location = New System.Drawing.Point(350, 18)
+        Me.maineme_chi_edu_mid_val_det_btn1.Name = "maineme_chi_edu_mid_val_det_btn1"
+        Me.maineme_chi_edu_mid_val_det_btn1.Size = New System.Drawing.Size(40, 21)
+        Me.maineme_chi_edu_mid_val_det_btn1.TabIndex = 10
+        Me.maineme_chi_edu_mid_val_det_btn1.Text = "詳細"
+        Me.maineme_chi_edu_mid_val_det_btn1.UseVisualStyleBackColor = True
+        '
+        'maineme_chi_edu_mid_val_label1
+        '
+        Me.maineme_chi_edu_mid_val_label1.AutoSize = True
+        Me.maineme_chi_edu_mid_val_label1.Location = New System.Drawing.Point(290, 3)
+        Me.maineme_chi_edu_mid_val_label1.Name = "maineme_chi_edu_mid_val_label1"
+        Me.maineme_chi_edu_mid_val_label1.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_mid_val_label1.TabIndex = 11
+        Me.maineme_chi_edu_mid_val_label1.Text = "中学校"
+        '
+        'maineme_chi_edu_ele_val_det_btn1
+        '
+        Me.maineme_chi_edu_ele_val_det_btn1.Location = New System.Drawing.Point(240, 18)
+        Me.maineme_chi_edu_ele_val_det_btn1.Name = "maineme_chi_edu_ele_val_det_btn1"
+        Me.maineme_chi_edu_ele_val_det_btn1.Size = New System.Drawing.Size(40, 21)
+        Me.maineme_chi_edu_ele_val_det_btn1.TabIndex = 12
+        Me.maineme_chi_edu_ele_val_det_btn1.Text = "詳細"
+        Me.maineme_chi_edu_ele_val_det_btn1.UseVisualStyleBackColor = True
+        '
+        'maineme_chi_edu_ele_val_label1
+        '
+        Me.maineme_chi_edu_ele_val_label1.AutoSize = True
+        Me.maineme_chi_edu_ele_val_label1.Location = New System.Drawing.Point(180, 3)
+        Me.maineme_chi_edu_ele_val_label1.Name = "maineme_chi_edu_ele_val_label1"
+        Me.maineme_chi_edu_ele_val_label1.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_ele_val_label1.TabIndex = 13
+        Me.maineme_chi_edu_ele_val_label1.Text = "小学校"
+        '
+        'maineme_chi_edu_kind_val_det_btn1
+        '
+        Me.maineme_chi_edu_kind_val_det_btn1.Location = New System.Drawing.Point(130, 18)
+        Me.maineme_chi_edu_kind_val_det_btn1.Name = "maineme_chi_edu_kind_val_det_btn1"
+        Me.maineme_chi_edu_kind_val_det_btn1.Size = New System.Drawing.Size(40, 21)
+        Me.maineme_chi_edu_kind_val_det_btn1.TabIndex = 14
+        Me.maineme_chi_edu_kind_val_det_btn1.Text = "詳細"
+        Me.maineme_chi_edu_kind_val_det_btn1.UseVisualStyleBackColor = True
+        '
+        'maineme_chi_edu_kind_val_label1
+        '
+        Me.maineme_chi_edu_kind_val_label1.AutoSize = True
+        Me.maineme_chi_edu_kind_val_label1.Location = New System.Drawing.Point(70, 3)
+        Me.maineme_chi_edu_kind_val_label1.Name = "maineme_chi_edu_kind_val_label1"
+        Me.maineme_chi_edu_kind_val_label1.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_kind_val_label1.TabIndex = 15
+        Me.maineme_chi_edu_kind_val_label1.Text = "幼稚園"
+        '
+        'maineme_chi_edu_school_val_label1
+        '
+        Me.maineme_chi_edu_school_val_label1.AutoSize = True
+        Me.maineme_chi_edu_school_val_label1.Location = New System.Drawing.Point(5, 24)
+        Me.maineme_chi_edu_school_val_label1.Name = "maineme_chi_edu_school_val_label1"
+        Me.maineme_chi_edu_school_val_label1.Size = New System.Drawing.Size(60, 12)
+        Me.maineme_chi_edu_school_val_label1.TabIndex = 16
+        Me.maineme_chi_edu_school_val_label1.Text = "教育費"
+        '
+        'maineme_chi_edu_school_test_val_btn1
+        '
+        Me.maineme_chi_edu_school_test_val_btn1.Location = New System.Drawing.Point(620, 17)
+        Me.maineme_chi_edu_school_test_val_btn1.Name = "maineme_chi_edu_school_test_val_btn1"
+        Me.maineme_chi_edu_school_test_val_btn1.Size = New System.Drawing.Size(100, 23)
+        Me.maineme_chi_edu_school_test_val_btn1.TabIndex = 17
+        Me.maineme_chi_edu_school_test_val_btn1.Text = "教育費参考資料"
+        Me.maineme_chi_edu_school_test_val_btn1.UseVisualStyleBackColor = True
+        '
+        'maineme_chi_edu_school_type_panel1
+        '
+        Me.maineme_chi_edu_school_type_panel1.Controls.Add(Me.maineme_chi_edu_area_mno1)
+        Me.maineme_chi_edu_school_type_panel1.Controls.Add(Me.maineme_chi_edu_area_label1)
+        Me.maineme_chi_edu_school_type_panel1.Controls.Add(Me.maineme_chi_edu_study_mno1)
+        Me.maineme_chi_edu_school_type_panel1.Controls.Add(Me.maineme_chi_edu_colleges_label1)
+        Me.maineme_chi_edu_school_type_panel1.Controls.Add(Me.maineme_chi_edu_college_mno1)
+        Me.maineme_chi_edu_school_type_panel1.Controls.Add(Me.maineme_chi_edu_high_school_mno1)
+        Me.maineme_chi_edu_school_type_panel1.Controls.Add(Me.maineme_chi_edu_mid_school_mno1)
+        Me.maineme_chi_edu_school_type_panel1.Controls.Add(Me.maineme_chi_edu_ele_school_mno1)
+        Me.maineme_chi_edu_school_type_panel1.Controls.Add(Me.maineme_chi_edu_kind_school_mno1)
+        Me.maineme_chi_edu_school_type_panel1.Controls.Add(Me.maineme_chi_edu_school_type_label1)
+        Me.maineme_chi_edu_school_type_panel1.Controls.Add(Me.maineme_chi_edu_college_label1)
+        Me.maineme_chi_edu_school_type_panel1.Controls.Add(Me.maineme_chi_edu_high_school_label1)
+        Me.maineme_chi_edu_school_type_panel1.Controls.Add(Me.maineme_chi_edu_mid_school_label1)
+        Me.maineme_chi_edu_school_type_panel1.Controls.Add(Me.maineme_chi_edu_ele_school_label1)
+        Me.maineme_chi_edu_school_type_panel1.Controls.Add(Me.maineme_chi_edu_kind_school_label1)
+        Me.maineme_chi_edu_school_type_panel1.Location = New System.Drawing.Point(3, 26)
+        Me.maineme_chi_edu_school_type_panel1.Name = "maineme_chi_edu_school_type_panel1"
+        Me.maineme_chi_edu_school_type_panel1.Size = New System.Drawing.Size(947, 46)
+        Me.maineme_chi_edu_school_type_panel1.TabIndex = 10
+        '
+        'maineme_chi_edu_area_mno1
+        '
+        Me.maineme_chi_edu_area_mno1.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_1BindingSource, "area_mno", True))
+        Me.maineme_chi_edu_area_mno1.DataSource = Me.Areamst1BindingSource1
+        Me.maineme_chi_edu_area_mno1.DisplayMember = "area_name"
+        Me.maineme_chi_edu_area_mno1.FormattingEnabled = True
+        Me.maineme_chi_edu_area_mno1.Location = New System.Drawing.Point(730, 19)
+        Me.maineme_chi_edu_area_mno1.Name = "maineme_chi_edu_area_mno1"
+        Me.maineme_chi_edu_area_mno1.Size = New System.Drawing.Size(100, 20)
+        Me.maineme_chi_edu_area_mno1.TabIndex = 0
+        Me.maineme_chi_edu_area_mno1.ValueMember = "area_name"
+        '
+        'maineme_chi_edu_area_label1
+        '
+        Me.maineme_chi_edu_area_label1.AutoSize = True
+        Me.maineme_chi_edu_area_label1.Location = New System.Drawing.Point(730, 3)
+        Me.maineme_chi_edu_area_label1.Name = "maineme_chi_edu_area_label1"
+        Me.maineme_chi_edu_area_label1.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_area_label1.TabIndex = 1
+        Me.maineme_chi_edu_area_label1.Text = "住まい"
+        '
+        'maineme_chi_edu_study_mno1
+        '
+        Me.maineme_chi_edu_study_mno1.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_1BindingSource, "study_mno", True))
+        Me.maineme_chi_edu_study_mno1.DataSource = Me.Studymst1BindingSource1
+        Me.maineme_chi_edu_study_mno1.DisplayMember = "study_name"
+        Me.maineme_chi_edu_study_mno1.FormattingEnabled = True
+        Me.maineme_chi_edu_study_mno1.Location = New System.Drawing.Point(620, 19)
+        Me.maineme_chi_edu_study_mno1.Name = "maineme_chi_edu_study_mno1"
+        Me.maineme_chi_edu_study_mno1.Size = New System.Drawing.Size(100, 20)
+        Me.maineme_chi_edu_study_mno1.TabIndex = 2
+        Me.maineme_chi_edu_study_mno1.ValueMember = "study_name"
+        '
+        'maineme_chi_edu_colleges_label1
+        '
+        Me.maineme_chi_edu_colleges_label1.AutoSize = True
+        Me.maineme_chi_edu_colleges_label1.Location = New System.Drawing.Point(620, 3)
+        Me.maineme_chi_edu_colleges_label1.Name = "maineme_chi_edu_colleges_label1"
+        Me.maineme_chi_edu_colleges_label1.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_colleges_label1.TabIndex = 3
+        Me.maineme_chi_edu_colleges_label1.Text = "学部"
+        '
+        'maineme_chi_edu_college_mno1
+        '
+        Me.maineme_chi_edu_college_mno1.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_1BindingSource, "collenge_mno", True))
+        Me.maineme_chi_edu_college_mno1.DataSource = Me.Collengemst1BindingSource1
+        Me.maineme_chi_edu_college_mno1.DisplayMember = "collenge_name"
+        Me.maineme_chi_edu_college_mno1.FormattingEnabled = True
+        Me.maineme_chi_edu_college_mno1.Location = New System.Drawing.Point(510, 19)
+        Me.maineme_chi_edu_college_mno1.Name = "maineme_chi_edu_college_mno1"
+        Me.maineme_chi_edu_college_mno1.Size = New System.Drawing.Size(100, 20)
+        Me.maineme_chi_edu_college_mno1.TabIndex = 4
+        Me.maineme_chi_edu_college_mno1.ValueMember = "collenge_name"
+        '
+        'maineme_chi_edu_high_school_mno1
+        '
+        Me.maineme_chi_edu_high_school_mno1.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_1BindingSource, "high_school_mno", True))
+        Me.maineme_chi_edu_high_school_mno1.DataSource = Me.SchoolmstmeBindingSource
+        Me.maineme_chi_edu_high_school_mno1.DisplayMember = "school_name"
+        Me.maineme_chi_edu_high_school_mno1.FormattingEnabled = True
+        Me.maineme_chi_edu_high_school_mno1.Location = New System.Drawing.Point(400, 19)
+        Me.maineme_chi_edu_high_school_mno1.Name = "maineme_chi_edu_high_school_mno1"
+        Me.maineme_chi_edu_high_school_mno1.Size = New System.Drawing.Size(100, 20)
+        Me.maineme_chi_edu_high_school_mno1.TabIndex = 5
+        Me.maineme_chi_edu_high_school_mno1.ValueMember = "school_name"
+        '
+        'maineme_chi_edu_mid_school_mno1
+        '
+        Me.maineme_chi_edu_mid_school_mno1.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_1BindingSource, "mid_school_mno", True))
+        Me.maineme_chi_edu_mid_school_mno1.DataSource = Me.Schoolmstme1BindingSource1
+        Me.maineme_chi_edu_mid_school_mno1.DisplayMember = "school_name"
+        Me.maineme_chi_edu_mid_school_mno1.FormattingEnabled = True
+        Me.maineme_chi_edu_mid_school_mno1.Location = New System.Drawing.Point(290, 19)
+        Me.maineme_chi_edu_mid_school_mno1.Name = "maineme_chi_edu_mid_school_mno1"
+        Me.maineme_chi_edu_mid_school_mno1.Size = New System.Drawing.Size(100, 20)
+        Me.maineme_chi_edu_mid_school_mno1.TabIndex = 6
+        Me.maineme_chi_edu_mid_school_mno1.ValueMember = "school_name"
+        '
+        'maineme_chi_edu_ele_school_mno1
+        '
+        Me.maineme_chi_edu_ele_school_mno1.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_1BindingSource, "ele_school_mno", True))
+        Me.maineme_chi_edu_ele_school_mno1.DataSource = Me.Schoolmstme2BindingSource1
+        Me.maineme_chi_edu_ele_school_mno1.DisplayMember = "school_name"
+        Me.maineme_chi_edu_ele_school_mno1.FormattingEnabled = True
+        Me.maineme_chi_edu_ele_school_mno1.Location = New System.Drawing.Point(180, 19)
+        Me.maineme_chi_edu_ele_school_mno1.Name = "maineme_chi_edu_ele_school_mno1"
+        Me.maineme_chi_edu_ele_school_mno1.Size = New System.Drawing.Size(100, 20)
+        Me.maineme_chi_edu_ele_school_mno1.TabIndex = 7
+        Me.maineme_chi_edu_ele_school_mno1.ValueMember = "school_name"
+        '
+        'maineme_chi_edu_kind_school_mno1
+        '
+        Me.maineme_chi_edu_kind_school_mno1.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_1BindingSource, "kind_school_mno", True))
+        Me.maineme_chi_edu_kind_school_mno1.DataSource = Me.Schoolmstme3BindingSource1
+        Me.maineme_chi_edu_kind_school_mno1.DisplayMember = "school_name"
+        Me.maineme_chi_edu_kind_school_mno1.FormattingEnabled = True
+        Me.maineme_chi_edu_kind_school_mno1.Location = New System.Drawing.Point(70, 19)
+        Me.maineme_chi_edu_kind_school_mno1.Name = "maineme_chi_edu_kind_school_mno1"
+        Me.maineme_chi_edu_kind_school_mno1.Size = New System.Drawing.Size(100, 20)
+        Me.maineme_chi_edu_kind_school_mno1.TabIndex = 8
+        Me.maineme_chi_edu_kind_school_mno1.ValueMember = "school_name"
+        '
+        'maineme_chi_edu_school_type_label1
+        '
+        Me.maineme_chi_edu_school_type_label1.AutoSize = True
+        Me.maineme_chi_edu_school_type_label1.Location = New System.Drawing.Point(5, 24)
+        Me.maineme_chi_edu_school_type_label1.Name = "maineme_chi_edu_school_type_label1"
+        Me.maineme_chi_edu_school_type_label1.Size = New System.Drawing.Size(60, 12)
+        Me.maineme_chi_edu_school_type_label1.TabIndex = 9
+        Me.maineme_chi_edu_school_type_label1.Text = "学校種別"
+        '
+        'maineme_chi_edu_college_label1
+        '
+        Me.maineme_chi_edu_college_label1.AutoSize = True
+        Me.maineme_chi_edu_college_label1.Location = New System.Drawing.Point(510, 3)
+        Me.maineme_chi_edu_college_label1.Name = "maineme_chi_edu_college_label1"
+        Me.maineme_chi_edu_college_label1.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_college_label1.TabIndex = 10
+        Me.maineme_chi_edu_college_label1.Text = "大学"
+        '
+        'maineme_chi_edu_high_school_label1
+        '
+        Me.maineme_chi_edu_high_school_label1.AutoSize = True
+        Me.maineme_chi_edu_high_school_label1.Location = New System.Drawing.Point(400, 3)
+        Me.maineme_chi_edu_high_school_label1.Name = "maineme_chi_edu_high_school_label1"
+        Me.maineme_chi_edu_high_school_label1.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_high_school_label1.TabIndex = 11
+        Me.maineme_chi_edu_high_school_label1.Text = "高校"
+        '
+        'maineme_chi_edu_mid_school_label1
+        '
+        Me.maineme_chi_edu_mid_school_label1.AutoSize = True
+        Me.maineme_chi_edu_mid_school_label1.Location = New System.Drawing.Point(290, 3)
+        Me.maineme_chi_edu_mid_school_label1.Name = "maineme_chi_edu_mid_school_label1"
+        Me.maineme_chi_edu_mid_school_label1.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_mid_school_label1.TabIndex = 12
+        Me.maineme_chi_edu_mid_school_label1.Text = "中学校"
+        '
+        'maineme_chi_edu_ele_school_label1
+        '
+        Me.maineme_chi_edu_ele_school_label1.AutoSize = True
+        Me.maineme_chi_edu_ele_school_label1.Location = New System.Drawing.Point(180, 3)
+        Me.maineme_chi_edu_ele_school_label1.Name = "maineme_chi_edu_ele_school_label1"
+        Me.maineme_chi_edu_ele_school_label1.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_ele_school_label1.TabIndex = 13
+        Me.maineme_chi_edu_ele_school_label1.Text = "小学校"
+        '
+        'maineme_chi_edu_kind_school_label1
+        '
+        Me.maineme_chi_edu_kind_school_label1.AutoSize = True
+        Me.maineme_chi_edu_kind_school_label1.Location = New System.Drawing.Point(70, 3)
+        Me.maineme_chi_edu_kind_school_label1.Name = "maineme_chi_edu_kind_school_label1"
+        Me.maineme_chi_edu_kind_school_label1.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_kind_school_label1.TabIndex = 14
+        Me.maineme_chi_edu_kind_school_label1.Text = "幼稚園"
+        '
+        'maineme_chi_edu_all_val_panel1
+        '
+        Me.maineme_chi_edu_all_val_panel1.Controls.Add(Me.maineme_chi_edu_all_val_label1)
+        Me.maineme_chi_edu_all_val_panel1.Controls.Add(Me.maineme_chi_edu_all_upval_label1)
+        Me.maineme_chi_edu_all_val_panel1.Controls.Add(Me.maineme_chi_edu_all_vals_label1)
+        Me.maineme_chi_edu_all_val_panel1.Location = New System.Drawing.Point(851, 74)
+        Me.maineme_chi_edu_all_val_panel1.Name = "maineme_chi_edu_all_val_panel1"
+        Me.maineme_chi_edu_all_val_panel1.Size = New System.Drawing.Size(97, 46)
+        Me.maineme_chi_edu_all_val_panel1.TabIndex = 11
+        '
+        'maineme_chi_edu_all_val_label1
+        '
+        Me.maineme_chi_edu_all_val_label1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_1BindingSource, "all_val", True))
+        Me.maineme_chi_edu_all_val_label1.Location = New System.Drawing.Point(3, 17)
+        Me.maineme_chi_edu_all_val_label1.Name = "maineme_chi_edu_all_val_label1"
+        Me.maineme_chi_edu_all_val_label1.Size = New System.Drawing.Size(80, 12)
+        Me.maineme_chi_edu_all_val_label1.TabIndex = 0
+        '
+        'maineme_chi_edu_all_upval_label1
+        '
+        Me.maineme_chi_edu_all_upval_label1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_1BindingSource, "upall_val", True))
+        Me.maineme_chi_edu_all_upval_label1.Location = New System.Drawing.Point(3, 30)
+        Me.maineme_chi_edu_all_upval_label1.Name = "maineme_chi_edu_all_upval_label1"
+        Me.maineme_chi_edu_all_upval_label1.Size = New System.Drawing.Size(80, 12)
+        Me.maineme_chi_edu_all_upval_label1.TabIndex = 1
+        '
+        'maineme_chi_edu_all_vals_label1
+        '
+        Me.maineme_chi_edu_all_vals_label1.AutoSize = True
+        Me.maineme_chi_edu_all_vals_label1.Location = New System.Drawing.Point(3, 3)
+        Me.maineme_chi_edu_all_vals_label1.Name = "maineme_chi_edu_all_vals_label1"
+        Me.maineme_chi_edu_all_vals_label1.Size = New System.Drawing.Size(60, 12)
+        Me.maineme_chi_edu_all_vals_label1.TabIndex = 2
+        Me.maineme_chi_edu_all_vals_label1.Text = "合計金額"
+        '
+        'maineme_chi_edu2
+        '
+        Me.maineme_chi_edu2.Controls.Add(Me.maineme_chi_edu_grade_label2)
+        Me.maineme_chi_edu2.Controls.Add(Me.maineme_chi_edu_year_label2)
+        Me.maineme_chi_edu2.Controls.Add(Me.maineme_chi_edu_year_text2)
+        Me.maineme_chi_edu2.Controls.Add(Me.maineme_chi_edu_status_label2)
+        Me.maineme_chi_edu2.Controls.Add(Me.maineme_chi_edu_status_combo2)
+        Me.maineme_chi_edu2.Controls.Add(Me.maineme_chi_edu_fs_age_label2)
+        Me.maineme_chi_edu2.Controls.Add(Me.maineme_chi_edu_age_label2)
+        Me.maineme_chi_edu2.Controls.Add(Me.maineme_chi_edu_fsno_label2)
+        Me.maineme_chi_edu2.Controls.Add(Me.maineme_chi_edu_fsno_text2)
+        Me.maineme_chi_edu2.Controls.Add(Me.maineme_chi_edu_school_val_panel2)
+        Me.maineme_chi_edu2.Controls.Add(Me.maineme_chi_edu_school_type_panel2)
+        Me.maineme_chi_edu2.Controls.Add(Me.maineme_chi_edu_all_val_panel2)
+        Me.maineme_chi_edu2.Dock = System.Windows.Forms.DockStyle.Top
+        Me.maineme_chi_edu2.Location = New System.Drawing.Point(6, 166)
+        Me.maineme_chi_edu2.Name = "maineme_chi_edu2"
+        Me.maineme_chi_edu2.Size = New System.Drawing.Size(957, 124)
+        Me.maineme_chi_edu2.TabIndex = 3
+        '
+        'maineme_chi_edu_grade_label2
+        '
+        Me.maineme_chi_edu_grade_label2.AutoSize = True
+        Me.maineme_chi_edu_grade_label2.Location = New System.Drawing.Point(413, 8)
+        Me.maineme_chi_edu_grade_label2.Name = "maineme_chi_edu_grade_label2"
+        Me.maineme_chi_edu_grade_label2.Size = New System.Drawing.Size(30, 12)
+        Me.maineme_chi_edu_grade_label2.TabIndex = 0
+        Me.maineme_chi_edu_grade_label2.Text = "年生"
+        '
+        'maineme_chi_edu_year_label2
+        '
+        Me.maineme_chi_edu_year_label2.AutoSize = True
+        Me.maineme_chi_edu_year_label2.Location = New System.Drawing.Point(351, 8)
+        Me.maineme_chi_edu_year_label2.Name = "maineme_chi_edu_year_label2"
+        Me.maineme_chi_edu_year_label2.Size = New System.Drawing.Size(30, 12)
+        Me.maineme_chi_edu_year_label2.TabIndex = 1
+        Me.maineme_chi_edu_year_label2.Text = "学年"
+        '
+        'maineme_chi_edu_year_text2
+        '
+        Me.maineme_chi_edu_year_text2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_2BindingSource, "sch_status_grade", True))
+        Me.maineme_chi_edu_year_text2.Location = New System.Drawing.Point(387, 8)
+        Me.maineme_chi_edu_year_text2.Name = "maineme_chi_edu_year_text2"
+        Me.maineme_chi_edu_year_text2.Size = New System.Drawing.Size(20, 12)
+        Me.maineme_chi_edu_year_text2.TabIndex = 2
+        '
+        'maineme_chi_edu_status_label2
+        '
+        Me.maineme_chi_edu_status_label2.AutoSize = True
+        Me.maineme_chi_edu_status_label2.Location = New System.Drawing.Point(229, 8)
+        Me.maineme_chi_edu_status_label2.Name = "maineme_chi_edu_status_label2"
+        Me.maineme_chi_edu_status_label2.Size = New System.Drawing.Size(50, 12)
+        Me.maineme_chi_edu_status_label2.TabIndex = 3
+        Me.maineme_chi_edu_status_label2.Text = "就学状況"
+        '
+        'maineme_chi_edu_status_combo2
+        '
+        Me.maineme_chi_edu_status_combo2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_2BindingSource, "sch_status_mno", True))
+        Me.maineme_chi_edu_status_combo2.Location = New System.Drawing.Point(285, 8)
+        Me.maineme_chi_edu_status_combo2.Name = "maineme_chi_edu_status_combo2"
+        Me.maineme_chi_edu_status_combo2.Size = New System.Drawing.Size(60, 12)
+        Me.maineme_chi_edu_status_combo2.TabIndex = 4
+        '
+        'maineme_chi_edu_fs_age_label2
+        '
+        Me.maineme_chi_edu_fs_age_label2.AutoSize = True
+        Me.maineme_chi_edu_fs_age_label2.Location = New System.Drawing.Point(183, 8)
+        Me.maineme_chi_edu_fs_age_label2.Name = "maineme_chi_edu_fs_age_label2"
+        Me.maineme_chi_edu_fs_age_label2.Size = New System.Drawing.Size(40, 12)
+        Me.maineme_chi_edu_fs_age_label2.TabIndex = 5
+        '
+        'maineme_chi_edu_age_label2
+        '
+        Me.maineme_chi_edu_age_label2.AutoSize = True
+        Me.maineme_chi_edu_age_label2.Location = New System.Drawing.Point(147, 8)
+        Me.maineme_chi_edu_age_label2.Name = "maineme_chi_edu_age_label2"
+        Me.maineme_chi_edu_age_label2.Size = New System.Drawing.Size(30, 12)
+        Me.maineme_chi_edu_age_label2.TabIndex = 6
+        Me.maineme_chi_edu_age_label2.Text = "年齢"
+        '
+        'maineme_chi_edu_fsno_label2
+        '
+        Me.maineme_chi_edu_fsno_label2.AutoSize = True
+        Me.maineme_chi_edu_fsno_label2.Location = New System.Drawing.Point(5, 8)
+        Me.maineme_chi_edu_fsno_label2.Name = "maineme_chi_edu_fsno_label2"
+        Me.maineme_chi_edu_fsno_label2.Size = New System.Drawing.Size(40, 12)
+        Me.maineme_chi_edu_fsno_label2.TabIndex = 7
+        Me.maineme_chi_edu_fsno_label2.Text = "お子様"
+        '
+        'maineme_chi_edu_fsno_text2
+        '
+        Me.maineme_chi_edu_fsno_text2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_2BindingSource, "child_edu_fs_no", True))
+        Me.maineme_chi_edu_fsno_text2.Location = New System.Drawing.Point(51, 8)
+        Me.maineme_chi_edu_fsno_text2.Name = "maineme_chi_edu_fsno_text2"
+        Me.maineme_chi_edu_fsno_text2.Size = New System.Drawing.Size(90, 12)
+        Me.maineme_chi_edu_fsno_text2.TabIndex = 8
+        '
+        'maineme_chi_edu_school_val_panel2
+        '
+        Me.maineme_chi_edu_school_val_panel2.Controls.Add(Me.maineme_chi_edu_ele_school_val2)
+        Me.maineme_chi_edu_school_val_panel2.Controls.Add(Me.maineme_chi_edu_kind_school_val2)
+        Me.maineme_chi_edu_school_val_panel2.Controls.Add(Me.maineme_chi_edu_colleges_val_label2)
+        Me.maineme_chi_edu_school_val_panel2.Controls.Add(Me.maineme_chi_edu_college_val_det_btn2)
+        Me.maineme_chi_edu_school_val_panel2.Controls.Add(Me.maineme_chi_edu_college_val_label2)
+        Me.maineme_chi_edu_school_val_panel2.Controls.Add(Me.maineme_chi_edu_high_val_det_btn2)
+        Me.maineme_chi_edu_school_val_panel2.Controls.Add(Me.maineme_chi_edu_high_val_label2)
+        Me.maineme_chi_edu_school_val_panel2.Controls.Add(Me.maineme_chi_edu_mid_val_det_btn2)
+        Me.maineme_chi_edu_school_val_panel2.Controls.Add(Me.maineme_chi_edu_mid_val_label2)
+        Me.maineme_chi_edu_school_val_panel2.Controls.Add(Me.maineme_chi_edu_ele_val_det_btn2)
+        Me.maineme_chi_edu_school_val_panel2.Controls.Add(Me.maineme_chi_edu_ele_val_label2)
+        Me.maineme_chi_edu_school_val_panel2.Controls.Add(Me.maineme_chi_edu_kind_val_det_btn2)
+        Me.maineme_chi_edu_school_val_panel2.Controls.Add(Me.maineme_chi_edu_kind_val_label2)
+        Me.maineme_chi_edu_school_val_panel2.Controls.Add(Me.maineme_chi_edu_school_val_label2)
+        Me.maineme_chi_edu_school_val_panel2.Controls.Add(Me.maineme_chi_edu_mid_school_val2)
+        Me.maineme_chi_edu_school_val_panel2.Controls.Add(Me.maineme_chi_edu_high_school_val2)
+        Me.maineme_chi_edu_school_val_panel2.Controls.Add(Me.maineme_chi_edu_college_school_val2)
+        Me.maineme_chi_edu_school_val_panel2.Controls.Add(Me.maineme_chi_edu_school_test_val_btn2)
+        Me.maineme_chi_edu_school_val_panel2.Location = New System.Drawing.Point(3, 74)
+        Me.maineme_chi_edu_school_val_panel2.Name = "maineme_chi_edu_school_val_panel2"
+        Me.maineme_chi_edu_school_val_panel2.Size = New System.Drawing.Size(845, 46)
+        Me.maineme_chi_edu_school_val_panel2.TabIndex = 9
+        '
+        'maineme_chi_edu_ele_school_val2
+        '
+        Me.maineme_chi_edu_ele_school_val2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_2BindingSource, "ele_school_val", True))
+        Me.maineme_chi_edu_ele_school_val2.Location = New System.Drawing.Point(180, 19)
+        Me.maineme_chi_edu_ele_school_val2.Name = "maineme_chi_edu_ele_school_val2"
+        Me.maineme_chi_edu_ele_school_val2.Size = New System.Drawing.Size(58, 19)
+        Me.maineme_chi_edu_ele_school_val2.TabIndex = 0
+        '
+        'maineme_chi_edu_kind_school_val2
+        '
+        Me.maineme_chi_edu_kind_school_val2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_2BindingSource, "kind_school_val", True))
+        Me.maineme_chi_edu_kind_school_val2.Location = New System.Drawing.Point(70, 19)
+        Me.maineme_chi_edu_kind_school_val2.Name = "maineme_chi_edu_kind_school_val2"
+        Me.maineme_chi_edu_kind_school_val2.Size = New System.Drawing.Size(58, 19)
+        Me.maineme_chi_edu_kind_school_val2.TabIndex = 1
+        '
+        'maineme_chi_edu_colleges_val_label2
+        '
+        Me.maineme_chi_edu_colleges_val_label2.AutoSize = True
+        Me.maineme_chi_edu_colleges_val_label2.Location = New System.Drawing.Point(620, 3)
+        Me.maineme_chi_edu_colleges_val_label2.Name = "maineme_chi_edu_colleges_val_label2"
+        Me.maineme_chi_edu_colleges_val_label2.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_colleges_val_label2.TabIndex = 2
+        Me.maineme_chi_edu_colleges_val_label2.Text = "大学等"
+        '
+        'maineme_chi_edu_college_val_det_btn2
+        '
+        Me.maineme_chi_edu_college_val_det_btn2.Location = New System.Drawing.Point(570, 18)
+        Me.maineme_chi_edu_college_val_det_btn2.Name = "maineme_chi_edu_college_val_det_btn2"
+        Me.maineme_chi_edu_college_val_det_btn2.Size = New System.Drawing.Size(40, 21)
+        Me.maineme_chi_edu_college_val_det_btn2.TabIndex = 3
+        Me.maineme_chi_edu_college_val_det_btn2.Text = "詳細"
+        Me.maineme_chi_edu_college_val_det_btn2.UseVisualStyleBackColor = True
+        '
+        'maineme_chi_edu_college_val_label2
+        '
+        Me.maineme_chi_edu_college_val_label2.AutoSize = True
+        Me.maineme_chi_edu_college_val_label2.Location = New System.Drawing.Point(510, 3)
+        Me.maineme_chi_edu_college_val_label2.Name = "maineme_chi_edu_college_val_label2"
+        Me.maineme_chi_edu_college_val_label2.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_college_val_label2.TabIndex = 4
+        Me.maineme_chi_edu_college_val_label2.Text = "大学"
+        '
+        'maineme_chi_edu_high_val_det_btn2
+        '
+        Me.maineme_chi_edu_high_val_det_btn2.Location = New System.Drawing.Point(460, 18)
+        Me.maineme_chi_edu_high_val_det_btn2.Name = "maineme_chi_edu_high_val_det_btn2"
+        Me.maineme_chi_edu_high_val_det_btn2.Size = New System.Drawing.Size(40, 21)
+        Me.maineme_chi_edu_high_val_det_btn2.TabIndex = 5
+        Me.maineme_chi_edu_high_val_det_btn2.Text = "詳細"
+        Me.maineme_chi_edu_high_val_det_btn2.UseVisualStyleBackColor = True
+        '
+        'maineme_chi_edu_high_val_label2
+        '
+        Me.maineme_chi_edu_high_val_label2.AutoSize = True
+        Me.maineme_chi_edu_high_val_label2.Location = New System.Drawing.Point(400, 3)
+        Me.maineme_chi_edu_high_val_label2.Name = "maineme_chi_edu_high_val_label2"
+        Me.maineme_chi_edu_high_val_label2.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_high_val_label2.TabIndex = 6
+        Me.maineme_chi_edu_high_val_label2.Text = "高校"
+        '
+        'maineme_chi_edu_mid_val_det_btn2
+        '
+        Me.maineme_chi_edu_mid_val_det_btn2.Location = New System.Drawing.Point(350, 18)
+        Me.maineme_chi_edu_mid_val_det_btn2.Name = "maineme_chi_edu_mid_val_det_btn2"
+        Me.maineme_chi_edu_mid_val_det_btn2.Size = New System.Drawing.Size(40, 21)
+        Me.maineme_chi_edu_mid_val_det_btn2.TabIndex = 7
+        Me.maineme_chi_edu_mid_val_det_btn2.Text = "詳細"
+        Me.maineme_chi_edu_mid_val_det_btn2.UseVisualStyleBackColor = True
+        '
+        'maineme_chi_edu_mid_val_label2
+        '
+        Me.maineme_chi_edu_mid_val_label2.AutoSize = True
+        Me.maineme_chi_edu_mid_val_label2.Location = New System.Drawing.Point(290, 3)
+        Me.maineme_chi_edu_mid_val_label2.Name = "maineme_chi_edu_mid_val_label2"
+        Me.maineme_chi_edu_mid_val_label2.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_mid_val_label2.TabIndex = 8
+        Me.maineme_chi_edu_mid_val_label2.Text = "中学校"
+        '
+        'maineme_chi_edu_ele_val_det_btn2
+        '
+        Me.maineme_chi_edu_ele_val_det_btn2.Location = New System.Drawing.Point(240, 18)
+        Me.maineme_chi_edu_ele_val_det_btn2.Name = "maineme_chi_edu_ele_val_det_btn2"
+        Me.maineme_chi_edu_ele_val_det_btn2.Size = New System.Drawing.Size(40, 21)
+        Me.maineme_chi_edu_ele_val_det_btn2.TabIndex = 9
+        Me.maineme_chi_edu_ele_val_det_btn2.Text = "詳細"
+        Me.maineme_chi_edu_ele_val_det_btn2.UseVisualStyleBackColor = True
+        '
+        'maineme_chi_edu_ele_val_label2
+        '
+        Me.maineme_chi_edu_ele_val_label2.AutoSize = True
+        Me.maineme_chi_edu_ele_val_label2.Location = New System.Drawing.Point(180, 3)
+        Me.maineme_chi_edu_ele_val_label2.Name = "maineme_chi_edu_ele_val_label2"
+        Me.maineme_chi_edu_ele_val_label2.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_ele_val_label2.TabIndex = 10
+        Me.maineme_chi_edu_ele_val_label2.Text = "小学校"
+        '
+        'maineme_chi_edu_kind_val_det_btn2
+        '
+        Me.maineme_chi_edu_kind_val_det_btn2.Location = New System.Drawing.Point(130, 18)
+        Me.maineme_chi_edu_kind_val_det_btn2.Name = "maineme_chi_edu_kind_val_det_btn2"
+        Me.maineme_chi_edu_kind_val_det_btn2.Size = New System.Drawing.Size(40, 21)
+        Me.maineme_chi_edu_kind_val_det_btn2.TabIndex = 11
+        Me.maineme_chi_edu_kind_val_det_btn2.Text = "詳細"
+        Me.maineme_chi_edu_kind_val_det_btn2.UseVisualStyleBackColor = True
+        '
+        'maineme_chi_edu_kind_val_label2
+        '
+        Me.maineme_chi_edu_kind_val_label2.AutoSize = True
+        Me.maineme_chi_edu_kind_val_label2.Location = New System.Drawing.Point(70, 3)
+        Me.maineme_chi_edu_kind_val_label2.Name = "maineme_chi_edu_kind_val_label2"
+        Me.maineme_chi_edu_kind_val_label2.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_kind_val_label2.TabIndex = 12
+        Me.maineme_chi_edu_kind_val_label2.Text = "幼稚園"
+        '
+        'maineme_chi_edu_school_val_label2
+        '
+        Me.maineme_chi_edu_school_val_label2.AutoSize = True
+        Me.maineme_chi_edu_school_val_label2.Location = New System.Drawing.Point(5, 24)
+        Me.maineme_chi_edu_school_val_label2.Name = "maineme_chi_edu_school_val_label2"
+        Me.maineme_chi_edu_school_val_label2.Size = New System.Drawing.Size(60, 12)
+        Me.maineme_chi_edu_school_val_label2.TabIndex = 13
+        Me.maineme_chi_edu_school_val_label2.Text = "教育費"
+        '
+        'maineme_chi_edu_mid_school_val2
+        '
+        Me.maineme_chi_edu_mid_school_val2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_2BindingSource, "mid_school_val", True))
+        Me.maineme_chi_edu_mid_school_val2.Location = New System.Drawing.Point(290, 19)
+        Me.maineme_chi_edu_mid_school_val2.Name = "maineme_chi_edu_mid_school_val2"
+        Me.maineme_chi_edu_mid_school_val2.Size = New System.Drawing.Size(58, 19)
+        Me.maineme_chi_edu_mid_school_val2.TabIndex = 14
+        '
+        'maineme_chi_edu_high_school_val2
+        '
+        Me.maineme_chi_edu_high_school_val2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_2BindingSource, "high_school_val", True))
+        Me.maineme_chi_edu_high_school_val2.Location = New System.Drawing.Point(400, 19)
+        Me.maineme_chi_edu_high_school_val2.Name = "maineme_chi_edu_high_school_val2"
+        Me.maineme_chi_edu_high_school_val2.Size = New System.Drawing.Size(58, 19)
+        Me.maineme_chi_edu_high_school_val2.TabIndex = 15
+        '
+        'maineme_chi_edu_college_school_val2
+        '
+        Me.maineme_chi_edu_college_school_val2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_2BindingSource, "univ_school_val", True))
+        Me.maineme_chi_edu_college_school_val2.Location = New System.Drawing.Point(510, 19)
+        Me.maineme_chi_edu_college_school_val2.Name = "maineme_chi_edu_college_school_val2"
+        Me.maineme_chi_edu_college_school_val2.Size = New System.Drawing.Size(58, 19)
+        Me.maineme_chi_edu_college_school_val2.TabIndex = 16
+        '
+        'maineme_chi_edu_school_test_val_btn2
+        '
+        Me.maineme_chi_edu_school_test_val_btn2.Location = New System.Drawing.Point(620, 17)
+        Me.maineme_chi_edu_school_test_val_btn2.Name = "maineme_chi_edu_school_test_val_btn2"
+        Me.maineme_chi_edu_school_test_val_btn2.Size = New System.Drawing.Size(100, 23)
+        Me.maineme_chi_edu_school_test_val_btn2.TabIndex = 17
+        Me.maineme_chi_edu_school_test_val_btn2.Text = "教育費参考資料"
+        Me.maineme_chi_edu_school_test_val_btn2.UseVisualStyleBackColor = True
+        '
+        'maineme_chi_edu_school_type_panel2
+        '
+        Me.maineme_chi_edu_school_type_panel2.Controls.Add(Me.maineme_chi_edu_area_mno2)
+        Me.maineme_chi_edu_school_type_panel2.Controls.Add(Me.maineme_chi_edu_area_label2)
+        Me.maineme_chi_edu_school_type_panel2.Controls.Add(Me.maineme_chi_edu_study_mno2)
+        Me.maineme_chi_edu_school_type_panel2.Controls.Add(Me.maineme_chi_edu_colleges_label2)
+        Me.maineme_chi_edu_school_type_panel2.Controls.Add(Me.maineme_chi_edu_college_mno2)
+        Me.maineme_chi_edu_school_type_panel2.Controls.Add(Me.maineme_chi_edu_high_school_mno2)
+        Me.maineme_chi_edu_school_type_panel2.Controls.Add(Me.maineme_chi_edu_mid_school_mno2)
+        Me.maineme_chi_edu_school_type_panel2.Controls.Add(Me.maineme_chi_edu_ele_school_mno2)
+        Me.maineme_chi_edu_school_type_panel2.Controls.Add(Me.maineme_chi_edu_kind_school_mno2)
+        Me.maineme_chi_edu_school_type_panel2.Controls.Add(Me.maineme_chi_edu_school_type_label2)
+        Me.maineme_chi_edu_school_type_panel2.Controls.Add(Me.maineme_chi_edu_college_label2)
+        Me.maineme_chi_edu_school_type_panel2.Controls.Add(Me.maineme_chi_edu_high_school_label2)
+        Me.maineme_chi_edu_school_type_panel2.Controls.Add(Me.maineme_chi_edu_mid_school_label2)
+        Me.maineme_chi_edu_school_type_panel2.Controls.Add(Me.maineme_chi_edu_ele_school_label2)
+        Me.maineme_chi_edu_school_type_panel2.Controls.Add(Me.maineme_chi_edu_kind_school_label2)
+        Me.maineme_chi_edu_school_type_panel2.Location = New System.Drawing.Point(3, 26)
+        Me.maineme_chi_edu_school_type_panel2.Name = "maineme_chi_edu_school_type_panel2"
+        Me.maineme_chi_edu_school_type_panel2.Size = New System.Drawing.Size(947, 46)
+        Me.maineme_chi_edu_school_type_panel2.TabIndex = 10
+        '
+        'maineme_chi_edu_area_mno2
+        '
+        Me.maineme_chi_edu_area_mno2.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_2BindingSource, "area_mno", True))
+        Me.maineme_chi_edu_area_mno2.DataSource = Me.Areamst11BindingSource
+        Me.maineme_chi_edu_area_mno2.DisplayMember = "area_name"
+        Me.maineme_chi_edu_area_mno2.FormattingEnabled = True
+        Me.maineme_chi_edu_area_mno2.Location = New System.Drawing.Point(730, 19)
+        Me.maineme_chi_edu_area_mno2.Name = "maineme_chi_edu_area_mno2"
+        Me.maineme_chi_edu_area_mno2.Size = New System.Drawing.Size(100, 20)
+        Me.maineme_chi_edu_area_mno2.TabIndex = 0
+        Me.maineme_chi_edu_area_mno2.ValueMember = "area_name"
+        '
+        'maineme_chi_edu_area_label2
+        '
+        Me.maineme_chi_edu_area_label2.AutoSize = True
+        Me.maineme_chi_edu_area_label2.Location = New System.Drawing.Point(730, 3)
+        Me.maineme_chi_edu_area_label2.Name = "maineme_chi_edu_area_label2"
+        Me.maineme_chi_edu_area_label2.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_area_label2.TabIndex = 1
+        Me.maineme_chi_edu_area_label2.Text = "住まい"
+        '
+        'maineme_chi_edu_study_mno2
+        '
+        Me.maineme_chi_edu_study_mno2.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_2BindingSource, "study_mno", True))
+        Me.maineme_chi_edu_study_mno2.DataSource = Me.Studymst11BindingSource
+        Me.maineme_chi_edu_study_mno2.DisplayMember = "study_name"
+        Me.maineme_chi_edu_study_mno2.FormattingEnabled = True
+        Me.maineme_chi_edu_study_mno2.Location = New System.Drawing.Point(620, 19)
+        Me.maineme_chi_edu_study_mno2.Name = "maineme_chi_edu_study_mno2"
+        Me.maineme_chi_edu_study_mno2.Size = New System.Drawing.Size(100, 20)
+        Me.maineme_chi_edu_study_mno2.TabIndex = 2
+        Me.maineme_chi_edu_study_mno2.ValueMember = "study_name"
+        '
+        'maineme_chi_edu_colleges_label2
+        '
+        Me.maineme_chi_edu_colleges_label2.AutoSize = True
+        Me.maineme_chi_edu_colleges_label2.Location = New System.Drawing.Point(620, 3)
+        Me.maineme_chi_edu_colleges_label2.Name = "maineme_chi_edu_colleges_label2"
+        Me.maineme_chi_edu_colleges_label2.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_colleges_label2.TabIndex = 3
+        Me.maineme_chi_edu_colleges_label2.Text = "学部"
+        '
+        'maineme_chi_edu_college_mno2
+        '
+        Me.maineme_chi_edu_college_mno2.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_2BindingSource, "collenge_mno", True))
+        Me.maineme_chi_edu_college_mno2.DataSource = Me.Collengemst11BindingSource
+        Me.maineme_chi_edu_college_mno2.DisplayMember = "collenge_name"
+        Me.maineme_chi_edu_college_mno2.FormattingEnabled = True
+        Me.maineme_chi_edu_college_mno2.Location = New System.Drawing.Point(510, 19)
+        Me.maineme_chi_edu_college_mno2.Name = "maineme_chi_edu_college_mno2"
+        Me.maineme_chi_edu_college_mno2.Size = New System.Drawing.Size(100, 20)
+        Me.maineme_chi_edu_college_mno2.TabIndex = 4
+        Me.maineme_chi_edu_college_mno2.ValueMember = "collenge_name"
+        '
+        'maineme_chi_edu_high_school_mno2
+        '
+        Me.maineme_chi_edu_high_school_mno2.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_2BindingSource, "high_school_mno", True))
+        Me.maineme_chi_edu_high_school_mno2.DataSource = Me.Schoolmstme1BindingSource
+        Me.maineme_chi_edu_high_school_mno2.DisplayMember = "school_name"
+        Me.maineme_chi_edu_high_school_mno2.FormattingEnabled = True
+        Me.maineme_chi_edu_high_school_mno2.Location = New System.Drawing.Point(400, 19)
+        Me.maineme_chi_edu_high_school_mno2.Name = "maineme_chi_edu_high_school_mno2"
+        Me.maineme_chi_edu_high_school_mno2.Size = New System.Drawing.Size(100, 20)
+        Me.maineme_chi_edu_high_school_mno2.TabIndex = 5
+        Me.maineme_chi_edu_high_school_mno2.ValueMember = "school_name"
+        '
+        'maineme_chi_edu_mid_school_mno2
+        '
+        Me.maineme_chi_edu_mid_school_mno2.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_2BindingSource, "mid_school_mno", True))
+        Me.maineme_chi_edu_mid_school_mno2.DataSource = Me.Schoolmstme11BindingSource
+        Me.maineme_chi_edu_mid_school_mno2.DisplayMember = "school_name"
+        Me.maineme_chi_edu_mid_school_mno2.FormattingEnabled = True
+        Me.maineme_chi_edu_mid_school_mno2.Location = New System.Drawing.Point(290, 19)
+        Me.maineme_chi_edu_mid_school_mno2.Name = "maineme_chi_edu_mid_school_mno2"
+        Me.maineme_chi_edu_mid_school_mno2.Size = New System.Drawing.Size(100, 20)
+        Me.maineme_chi_edu_mid_school_mno2.TabIndex = 6
+        Me.maineme_chi_edu_mid_school_mno2.ValueMember = "school_name"
+        '
+        'maineme_chi_edu_ele_school_mno2
+        '
+        Me.maineme_chi_edu_ele_school_mno2.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_2BindingSource, "ele_school_mno", True))
+        Me.maineme_chi_edu_ele_school_mno2.DataSource = Me.Schoolmstme12BindingSource
+        Me.maineme_chi_edu_ele_school_mno2.DisplayMember = "school_name"
+        Me.maineme_chi_edu_ele_school_mno2.FormattingEnabled = True
+        Me.maineme_chi_edu_ele_school_mno2.Location = New System.Drawing.Point(180, 19)
+        Me.maineme_chi_edu_ele_school_mno2.Name = "maineme_chi_edu_ele_school_mno2"
+        Me.maineme_chi_edu_ele_school_mno2.Size = New System.Drawing.Size(100, 20)
+        Me.maineme_chi_edu_ele_school_mno2.TabIndex = 7
+        Me.maineme_chi_edu_ele_school_mno2.ValueMember = "school_name"
+        '
+        'maineme_chi_edu_kind_school_mno2
+        '
+        Me.maineme_chi_edu_kind_school_mno2.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_2BindingSource, "kind_school_mno", True))
+        Me.maineme_chi_edu_kind_school_mno2.DataSource = Me.Schoolmstme13BindingSource
+        Me.maineme_chi_edu_kind_school_mno2.DisplayMember = "school_name"
+        Me.maineme_chi_edu_kind_school_mno2.FormattingEnabled = True
+        Me.maineme_chi_edu_kind_school_mno2.Location = New System.Drawing.Point(70, 19)
+        Me.maineme_chi_edu_kind_school_mno2.Name = "maineme_chi_edu_kind_school_mno2"
+        Me.maineme_chi_edu_kind_school_mno2.Size = New System.Drawing.Size(100, 20)
+        Me.maineme_chi_edu_kind_school_mno2.TabIndex = 8
+        Me.maineme_chi_edu_kind_school_mno2.ValueMember = "school_name"
+        '
+        'maineme_chi_edu_school_type_label2
+        '
+        Me.maineme_chi_edu_school_type_label2.AutoSize = True
+        Me.maineme_chi_edu_school_type_label2.Location = New System.Drawing.Point(5, 24)
+        Me.maineme_chi_edu_school_type_label2.Name = "maineme_chi_edu_school_type_label2"
+        Me.maineme_chi_edu_school_type_label2.Size = New System.Drawing.Size(60, 12)
+        Me.maineme_chi_edu_school_type_label2.TabIndex = 9
+        Me.maineme_chi_edu_school_type_label2.Text = "学校種別"
+        '
+        'maineme_chi_edu_college_label2
+        '
+        Me.maineme_chi_edu_college_label2.AutoSize = True
+        Me.maineme_chi_edu_college_label2.Location = New System.Drawing.Point(510, 3)
+        Me.maineme_chi_edu_college_label2.Name = "maineme_chi_edu_college_label2"
+        Me.maineme_chi_edu_college_label2.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_college_label2.TabIndex = 10
+        Me.maineme_chi_edu_college_label2.Text = "大学"
+        '
+        'maineme_chi_edu_high_school_label2
+        '
+        Me.maineme_chi_edu_high_school_label2.AutoSize = True
+        Me.maineme_chi_edu_high_school_label2.Location = New System.Drawing.Point(400, 3)
+        Me.maineme_chi_edu_high_school_label2.Name = "maineme_chi_edu_high_school_label2"
+        Me.maineme_chi_edu_high_school_label2.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_high_school_label2.TabIndex = 11
+        Me.maineme_chi_edu_high_school_label2.Text = "高校"
+        '
+        'maineme_chi_edu_mid_school_label2
+        '
+        Me.maineme_chi_edu_mid_school_label2.AutoSize = True
+        Me.maineme_chi_edu_mid_school_label2.Location = New System.Drawing.Point(290, 3)
+        Me.maineme_chi_edu_mid_school_label2.Name = "maineme_chi_edu_mid_school_label2"
+        Me.maineme_chi_edu_mid_school_label2.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_mid_school_label2.TabIndex = 12
+        Me.maineme_chi_edu_mid_school_label2.Text = "中学校"
+        '
+        'maineme_chi_edu_ele_school_label2
+        '
+        Me.maineme_chi_edu_ele_school_label2.AutoSize = True
+        Me.maineme_chi_edu_ele_school_label2.Location = New System.Drawing.Point(180, 3)
+        Me.maineme_chi_edu_ele_school_label2.Name = "maineme_chi_edu_ele_school_label2"
+        Me.maineme_chi_edu_ele_school_label2.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_ele_school_label2.TabIndex = 13
+        Me.maineme_chi_edu_ele_school_label2.Text = "小学校"
     End Sub
 
 End Class

@@ -7,1459 +7,49 @@ Partial Class Form1
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponentPart3()
         '
-        'maineme_chi_edu_grade_label6
-        '
-        Me.maineme_chi_edu_grade_label6.AutoSize = True
-        Me.maineme_chi_edu_grade_label6.Location = New System.Drawing.Point(413, 8)
-        Me.maineme_chi_edu_grade_label6.Name = "maineme_chi_edu_grade_label6"
-        Me.maineme_chi_edu_grade_label6.Size = New System.Drawing.Size(30, 12)
-        Me.maineme_chi_edu_grade_label6.TabIndex = 0
-        Me.maineme_chi_edu_grade_label6.Text = "年生"
-        '
-        'maineme_chi_edu_year_label6
-        '
-        Me.maineme_chi_edu_year_label6.AutoSize = True
-        Me.maineme_chi_edu_year_label6.Location = New System.Drawing.Point(351, 8)
-        Me.maineme_chi_edu_year_label6.Name = "maineme_chi_edu_year_label6"
-        Me.maineme_chi_edu_year_label6.Size = New System.Drawing.Size(30, 12)
-        Me.maineme_chi_edu_year_label6.TabIndex = 1
-        Me.maineme_chi_edu_year_label6.Text = "学年"
-        '
-        'maineme_chi_edu_year_text6
-        '
-        Me.maineme_chi_edu_year_text6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_6BindingSource, "sch_status_grade", True))
-        Me.maineme_chi_edu_year_text6.Location = New System.Drawing.Point(387, 8)
-        Me.maineme_chi_edu_year_text6.Name = "maineme_chi_edu_year_text6"
-        Me.maineme_chi_edu_year_text6.Size = New System.Drawing.Size(20, 12)
-        Me.maineme_chi_edu_year_text6.TabIndex = 2
-        '
-        'maineme_chi_edu_status_label6
-        '
-        Me.maineme_chi_edu_status_label6.AutoSize = True
-        Me.maineme_chi_edu_status_label6.Location = New System.Drawing.Point(229, 8)
-        Me.maineme_chi_edu_status_label6.Name = "maineme_chi_edu_status_label6"
-        Me.maineme_chi_edu_status_label6.Size = New System.Drawing.Size(50, 12)
-        Me.maineme_chi_edu_status_label6.TabIndex = 3
-        Me.maineme_chi_edu_status_label6.Text = "就学状況"
-        '
-        'maineme_chi_edu_status_combo6
-        '
-        Me.maineme_chi_edu_status_combo6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_6BindingSource, "sch_status_mno", True))
-        Me.maineme_chi_edu_status_combo6.Location = New System.Drawing.Point(285, 8)
-        Me.maineme_chi_edu_status_combo6.Name = "maineme_chi_edu_status_combo6"
-        Me.maineme_chi_edu_status_combo6.Size = New System.Drawing.Size(60, 12)
-        Me.maineme_chi_edu_status_combo6.TabIndex = 4
-        '
-        'maineme_chi_edu_fs_age_label6
-        '
-        Me.maineme_chi_edu_fs_age_label6.AutoSize = True
-        Me.maineme_chi_edu_fs_age_label6.Location = New System.Drawing.Point(183, 8)
-        Me.maineme_chi_edu_fs_age_label6.Name = "maineme_chi_edu_fs_age_label6"
-        Me.maineme_chi_edu_fs_age_label6.Size = New System.Drawing.Size(40, 12)
-        Me.maineme_chi_edu_fs_age_label6.TabIndex = 5
-        '
-        'maineme_chi_edu_age_label6
-        '
-        Me.maineme_chi_edu_age_label6.AutoSize = True
-        Me.maineme_chi_edu_age_label6.Location = New System.Drawing.Point(147, 8)
-        Me.maineme_chi_edu_age_label6.Name = "maineme_chi_edu_age_label6"
-        Me.maineme_chi_edu_age_label6.Size = New System.Drawing.Size(30, 12)
-        Me.maineme_chi_edu_age_label6.TabIndex = 6
-        Me.maineme_chi_edu_age_label6.Text = "年齢"
-        '
-        'maineme_chi_edu_fsno_label6
-        '
-        Me.maineme_chi_edu_fsno_label6.AutoSize = True
-        Me.maineme_chi_edu_fsno_label6.Location = New System.Drawing.Point(5, 8)
-        Me.maineme_chi_edu_fsno_label6.Name = "maineme_chi_edu_fsno_label6"
-        Me.maineme_chi_edu_fsno_label6.Size = New System.Drawing.Size(40, 12)
-        Me.maineme_chi_edu_fsno_label6.TabIndex = 7
-        Me.maineme_chi_edu_fsno_label6.Text = "お子様"
-        '
-        'maineme_chi_edu_fsno_text6
-        '
-        Me.maineme_chi_edu_fsno_text6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_6BindingSource, "child_edu_fs_no", True))
-        Me.maineme_chi_edu_fsno_text6.Location = New System.Drawing.Point(51, 8)
-        Me.maineme_chi_edu_fsno_text6.Name = "maineme_chi_edu_fsno_text6"
-        Me.maineme_chi_edu_fsno_text6.Size = New System.Drawing.Size(90, 12)
-        Me.maineme_chi_edu_fsno_text6.TabIndex = 8
-        '
-        'maineme_chi_edu_school_val_panel6
-        '
-        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_mid_school_val6)
-        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_kind_school_val6)
-        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_colleges_val_label6)
-        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_college_val_det_btn6)
-        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_college_val_label6)
-        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_high_val_det_btn6)
-        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_high_val_label6)
-        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_mid_val_det_btn6)
-        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_mid_val_label6)
-        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_ele_val_det_btn6)
-        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_ele_val_label6)
-        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_kind_val_det_btn6)
-        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_kind_val_label6)
-        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_school_val_label6)
-        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_all_val_label6)
-        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_ele_school_val6)
-        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_high_school_val6)
-        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_college_school_val6)
-        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_school_test_val_btn6)
-        Me.maineme_chi_edu_school_val_panel6.Location = New System.Drawing.Point(3, 74)
-        Me.maineme_chi_edu_school_val_panel6.Name = "maineme_chi_edu_school_val_panel6"
-        Me.maineme_chi_edu_school_val_panel6.Size = New System.Drawing.Size(845, 46)
-        Me.maineme_chi_edu_school_val_panel6.TabIndex = 9
-        '
-        'maineme_chi_edu_mid_school_val6
-        '
-        Me.maineme_chi_edu_mid_school_val6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_6BindingSource, "mid_school_val", True))
-        Me.maineme_chi_edu_mid_school_val6.Location = New System.Drawing.Point(290, 19)
-        Me.maineme_chi_edu_mid_school_val6.Name = "maineme_chi_edu_mid_school_val6"
-        Me.maineme_chi_edu_mid_school_val6.Size = New System.Drawing.Size(58, 19)
-        Me.maineme_chi_edu_mid_school_val6.TabIndex = 0
-        '
-        'maineme_chi_edu_kind_school_val6
-        '
-        Me.maineme_chi_edu_kind_school_val6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_6BindingSource, "kind_school_val", True))
-        Me.maineme_chi_edu_kind_school_val6.Location = New System.Drawing.Point(70, 19)
-        Me.maineme_chi_edu_kind_school_val6.Name = "maineme_chi_edu_kind_school_val6"
-        Me.maineme_chi_edu_kind_school_val6.Size = New System.Drawing.Size(58, 19)
-        Me.maineme_chi_edu_kind_school_val6.TabIndex = 1
-        '
-        'maineme_chi_edu_colleges_val_label6
-        '
-        Me.maineme_chi_edu_colleges_val_label6.AutoSize = True
-        Me.maineme_chi_edu_colleges_val_label6.Location = New System.Drawing.Point(620, 3)
-        Me.maineme_chi_edu_colleges_val_label6.Name = "maineme_chi_edu_colleges_val_label6"
-        Me.maineme_chi_edu_colleges_val_label6.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_colleges_val_label6.TabIndex = 2
-        Me.maineme_chi_edu_colleges_val_label6.Text = "大学等"
-        '
-        'maineme_chi_edu_college_val_det_btn6
-        '
-        Me.maineme_chi_edu_college_val_det_btn6.Location = New System.Drawing.Point(570, 18)
-        Me.maineme_chi_edu_college_val_det_btn6.Name = "maineme_chi_edu_college_val_det_btn6"
-        Me.maineme_chi_edu_college_val_det_btn6.Size = New System.Drawing.Size(40, 21)
-        Me.maineme_chi_edu_college_val_det_btn6.TabIndex = 3
-        Me.maineme_chi_edu_college_val_det_btn6.Text = "詳細"
-        Me.maineme_chi_edu_college_val_det_btn6.UseVisualStyleBackColor = True
-        '
-        'maineme_chi_edu_college_val_label6
-        '
-        Me.maineme_chi_edu_college_val_label6.AutoSize = True
-        Me.maineme_chi_edu_college_val_label6.Location = New System.Drawing.Point(510, 3)
-        Me.maineme_chi_edu_college_val_label6.Name = "maineme_chi_edu_college_val_label6"
-        Me.maineme_chi_edu_college_val_label6.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_college_val_label6.TabIndex = 4
-        Me.maineme_chi_edu_college_val_label6.Text = "大学"
-        '
-        'maineme_chi_edu_high_val_det_btn6
-        '
-        Me.maineme_chi_edu_high_val_det_btn6.Location = New System.Drawing.Point(460, 18)
-        Me.maineme_chi_edu_high_val_det_btn6.Name = "maineme_chi_edu_high_val_det_btn6"
-        Me.maineme_chi_edu_high_val_det_btn6.Size = New System.Drawing.Size(40, 21)
-        Me.maineme_chi_edu_high_val_det_btn6.TabIndex = 5
-        Me.maineme_chi_edu_high_val_det_btn6.Text = "詳細"
-        Me.maineme_chi_edu_high_val_det_btn6.UseVisualStyleBackColor = True
-        '
-        'maineme_chi_edu_high_val_label6
-        '
-        Me.maineme_chi_edu_high_val_label6.AutoSize = True
-        Me.maineme_chi_edu_high_val_label6.Location = New System.Drawing.Point(400, 3)
-        Me.maineme_chi_edu_high_val_label6.Name = "maineme_chi_edu_high_val_label6"
-        Me.maineme_chi_edu_high_val_label6.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_high_val_label6.TabIndex = 6
-        Me.maineme_chi_edu_high_val_label6.Text = "高校"
-        '
-        'maineme_chi_edu_mid_val_det_btn6
-        '
-        Me.maineme_chi_edu_mid_val_det_btn6.Location = New System.Drawing.Point(350, 18)
-        Me.maineme_chi_edu_mid_val_det_btn6.Name = "maineme_chi_edu_mid_val_det_btn6"
-        Me.maineme_chi_edu_mid_val_det_btn6.Size = New System.Drawing.Size(40, 21)
-        Me.maineme_chi_edu_mid_val_det_btn6.TabIndex = 7
-        Me.maineme_chi_edu_mid_val_det_btn6.Text = "詳細"
-        Me.maineme_chi_edu_mid_val_det_btn6.UseVisualStyleBackColor = True
-        '
-        'maineme_chi_edu_mid_val_label6
-        '
-        Me.maineme_chi_edu_mid_val_label6.AutoSize = True
-        Me.maineme_chi_edu_mid_val_label6.Location = New System.Drawing.Point(290, 3)
-        Me.maineme_chi_edu_mid_val_label6.Name = "maineme_chi_edu_mid_val_label6"
-        Me.maineme_chi_edu_mid_val_label6.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_mid_val_label6.TabIndex = 8
-        Me.maineme_chi_edu_mid_val_label6.Text = "中学校"
-        '
-        'maineme_chi_edu_ele_val_det_btn6
-        '
-        Me.maineme_chi_edu_ele_val_det_btn6.Location = New System.Drawing.Point(240, 18)
-        Me.maineme_chi_edu_ele_val_det_btn6.Name = "maineme_chi_edu_ele_val_det_btn6"
-        Me.maineme_chi_edu_ele_val_det_btn6.Size = New System.Drawing.Size(40, 21)
-        Me.maineme_chi_edu_ele_val_det_btn6.TabIndex = 9
-        Me.maineme_chi_edu_ele_val_det_btn6.Text = "詳細"
-        Me.maineme_chi_edu_ele_val_det_btn6.UseVisualStyleBackColor = True
-        '
-        'maineme_chi_edu_ele_val_label6
-        '
-        Me.maineme_chi_edu_ele_val_label6.AutoSize = True
-        Me.maineme_chi_edu_ele_val_label6.Location = New System.Drawing.Point(180, 3)
-        Me.maineme_chi_edu_ele_val_label6.Name = "maineme_chi_edu_ele_val_label6"
-        Me.maineme_chi_edu_ele_val_label6.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_ele_val_label6.TabIndex = 10
-        Me.maineme_chi_edu_ele_val_label6.Text = "小学校"
-        '
-        'maineme_chi_edu_kind_val_det_btn6
-        '
-        Me.maineme_chi_edu_kind_val_det_btn6.Location = New System.Drawing.Point(130, 18)
-        Me.maineme_chi_edu_kind_val_det_btn6.Name = "maineme_chi_edu_kind_val_det_btn6"
-        Me.maineme_chi_edu_kind_val_det_btn6.Size = New System.Drawing.Size(40, 21)
-        Me.maineme_chi_edu_kind_val_det_btn6.TabIndex = 11
-        Me.maineme_chi_edu_kind_val_det_btn6.Text = "詳細"
-        Me.maineme_chi_edu_kind_val_det_btn6.UseVisualStyleBackColor = True
-        '
-        'maineme_chi_edu_kind_val_label6
-        '
-        Me.maineme_chi_edu_kind_val_label6.AutoSize = True
-        Me.maineme_chi_edu_kind_val_label6.Location = New System.Drawing.Point(70, 3)
-        Me.maineme_chi_edu_kind_val_label6.Name = "maineme_chi_edu_kind_val_label6"
-        Me.maineme_chi_edu_kind_val_label6.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_kind_val_label6.TabIndex = 12
-        Me.maineme_chi_edu_kind_val_label6.Text = "幼稚園"
-        '
-        'maineme_chi_edu_school_val_label6
-        '
-        Me.maineme_chi_edu_school_val_label6.AutoSize = True
-        Me.maineme_chi_edu_school_val_label6.Location = New System.Drawing.Point(5, 24)
-        Me.maineme_chi_edu_school_val_label6.Name = "maineme_chi_edu_school_val_label6"
-        Me.maineme_chi_edu_school_val_label6.Size = New System.Drawing.Size(60, 12)
-        Me.maineme_chi_edu_school_val_label6.TabIndex = 13
-        Me.maineme_chi_edu_school_val_label6.Text = "教育費"
-        '
-        'maineme_chi_edu_all_val_label6
-        '
-        Me.maineme_chi_edu_all_val_label6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_6BindingSource, "all_val", True))
-        Me.maineme_chi_edu_all_val_label6.Location = New System.Drawing.Point(3, 17)
-        Me.maineme_chi_edu_all_val_label6.Name = "maineme_chi_edu_all_val_label6"
-        Me.maineme_chi_edu_all_val_label6.Size = New System.Drawing.Size(80, 12)
-        Me.maineme_chi_edu_all_val_label6.TabIndex = 14
-        '
-        'maineme_chi_edu_ele_school_val6
-        '
-        Me.maineme_chi_edu_ele_school_val6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_6BindingSource, "ele_school_val", True))
-        Me.maineme_chi_edu_ele_school_val6.Location = New System.Drawing.Point(180, 19)
-        Me.maineme_chi_edu_ele_school_val6.Name = "maineme_chi_edu_ele_school_val6"
-        Me.maineme_chi_edu_ele_school_val6.Size = New System.Drawing.Size(58, 19)
-        Me.maineme_chi_edu_ele_school_val6.TabIndex = 15
-        '
-        'maineme_chi_edu_high_school_val6
-        '
-        Me.maineme_chi_edu_high_school_val6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_6BindingSource, "high_school_val", True))
-        Me.maineme_chi_edu_high_school_val6.Location = New System.Drawing.Point(400, 19)
-        Me.maineme_chi_edu_high_school_val6.Name = "maineme_chi_edu_high_school_val6"
-        Me.maineme_chi_edu_high_school_val6.Size = New System.Drawing.Size(58, 19)
-        Me.maineme_chi_edu_high_school_val6.TabIndex = 16
-        '
-        'maineme_chi_edu_college_school_val6
-        '
-        Me.maineme_chi_edu_college_school_val6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_6BindingSource, "univ_school_val", True))
-        Me.maineme_chi_edu_college_school_val6.Location = New System.Drawing.Point(510, 19)
-        Me.maineme_chi_edu_college_school_val6.Name = "maineme_chi_edu_college_school_val6"
-        Me.maineme_chi_edu_college_school_val6.Size = New System.Drawing.Size(58, 19)
-        Me.maineme_chi_edu_college_school_val6.TabIndex = 17
-        '
-        'maineme_chi_edu_school_test_val_btn6
-        '
-        Me.maineme_chi_edu_school_test_val_btn6.Location = New System.Drawing.Point(620, 17)
-        Me.maineme_chi_edu_school_test_val_btn6.Name = "maineme_chi_edu_school_test_val_btn6"
-        Me.maineme_chi_edu_school_test_val_btn6.Size = New System.Drawing.Size(100, 23)
-        Me.maineme_chi_edu_school_test_val_btn6.TabIndex = 18
-        Me.maineme_chi_edu_school_test_val_btn6.Text = "教育費参考資料"
-        Me.maineme_chi_edu_school_test_val_btn6.UseVisualStyleBackColor = True
-        '
-        'maineme_chi_edu_school_type_panel6
-        '
-        Me.maineme_chi_edu_school_type_panel6.Controls.Add(Me.maineme_chi_edu_area_mno6)
-        Me.maineme_chi_edu_school_type_panel6.Controls.Add(Me.maineme_chi_edu_area_label6)
-        Me.maineme_chi_edu_school_type_panel6.Controls.Add(Me.maineme_chi_edu_study_mno6)
-        Me.maineme_chi_edu_school_type_panel6.Controls.Add(Me.maineme_chi_edu_colleges_label6)
-        Me.maineme_chi_edu_school_type_panel6.Controls.Add(Me.maineme_chi_edu_college_mno6)
-        Me.maineme_chi_edu_school_type_panel6.Controls.Add(Me.maineme_chi_edu_high_school_mno6)
-        Me.maineme_chi_edu_school_type_panel6.Controls.Add(Me.maineme_chi_edu_mid_school_mno6)
-        Me.maineme_chi_edu_school_type_panel6.Controls.Add(Me.maineme_chi_edu_ele_school_mno6)
-        Me.maineme_chi_edu_school_type_panel6.Controls.Add(Me.maineme_chi_edu_kind_school_mno6)
-        Me.maineme_chi_edu_school_type_panel6.Controls.Add(Me.maineme_chi_edu_school_type_label6)
-        Me.maineme_chi_edu_school_type_panel6.Controls.Add(Me.maineme_chi_edu_college_label6)
-        Me.maineme_chi_edu_school_type_panel6.Controls.Add(Me.maineme_chi_edu_high_school_label6)
-        Me.maineme_chi_edu_school_type_panel6.Controls.Add(Me.maineme_chi_edu_mid_school_label6)
-        Me.maineme_chi_edu_school_type_panel6.Controls.Add(Me.maineme_chi_edu_ele_school_label6)
-        Me.maineme_chi_edu_school_type_panel6.Controls.Add(Me.maineme_chi_edu_kind_school_label6)
-        Me.maineme_chi_edu_school_type_panel6.Location = New System.Drawing.Point(3, 26)
-        Me.maineme_chi_edu_school_type_panel6.Name = "maineme_chi_edu_school_type_panel6"
-        Me.maineme_chi_edu_school_type_panel6.Size = New System.Drawing.Size(947, 46)
-        Me.maineme_chi_edu_school_type_panel6.TabIndex = 10
-        '
-        'maineme_chi_edu_area_mno6
-        '
-        Me.maineme_chi_edu_area_mno6.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_6BindingSource, "area_mno", True))
-        Me.maineme_chi_edu_area_mno6.DataSource = Me.Areamst51BindingSource
-        Me.maineme_chi_edu_area_mno6.DisplayMember = "area_name"
-        Me.maineme_chi_edu_area_mno6.FormattingEnabled = True
-        Me.maineme_chi_edu_area_mno6.Location = New System.Drawing.Point(730, 19)
-        Me.maineme_chi_edu_area_mno6.Name = "maineme_chi_edu_area_mno6"
-        Me.maineme_chi_edu_area_mno6.Size = New System.Drawing.Size(100, 20)
-        Me.maineme_chi_edu_area_mno6.TabIndex = 0
-        Me.maineme_chi_edu_area_mno6.ValueMember = "area_name"
-        '
-        'maineme_chi_edu_area_label6
-        '
-        Me.maineme_chi_edu_area_label6.AutoSize = True
-        Me.maineme_chi_edu_area_label6.Location = New System.Drawing.Point(730, 3)
-        Me.maineme_chi_edu_area_label6.Name = "maineme_chi_edu_area_label6"
-        Me.maineme_chi_edu_area_label6.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_area_label6.TabIndex = 1
-        Me.maineme_chi_edu_area_label6.Text = "住まい"
-        '
-        'maineme_chi_edu_study_mno6
-        '
-        Me.maineme_chi_edu_study_mno6.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_6BindingSource, "study_mno", True))
-        Me.maineme_chi_edu_study_mno6.DataSource = Me.Studymst51BindingSource
-        Me.maineme_chi_edu_study_mno6.DisplayMember = "study_name"
-        Me.maineme_chi_edu_study_mno6.FormattingEnabled = True
-        Me.maineme_chi_edu_study_mno6.Location = New System.Drawing.Point(620, 19)
-        Me.maineme_chi_edu_study_mno6.Name = "maineme_chi_edu_study_mno6"
-        Me.maineme_chi_edu_study_mno6.Size = New System.Drawing.Size(100, 20)
-        Me.maineme_chi_edu_study_mno6.TabIndex = 2
-        Me.maineme_chi_edu_study_mno6.ValueMember = "study_name"
-        '
-        'maineme_chi_edu_colleges_label6
-        '
-        Me.maineme_chi_edu_colleges_label6.AutoSize = True
-        Me.maineme_chi_edu_colleges_label6.Location = New System.Drawing.Point(620, 3)
-        Me.maineme_chi_edu_colleges_label6.Name = "maineme_chi_edu_colleges_label6"
-        Me.maineme_chi_edu_colleges_label6.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_colleges_label6.TabIndex = 3
-        Me.maineme_chi_edu_colleges_label6.Text = "学部"
-        '
-        'maineme_chi_edu_college_mno6
-        '
-        Me.maineme_chi_edu_college_mno6.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_6BindingSource, "collenge_mno", True))
-        Me.maineme_chi_edu_college_mno6.DataSource = Me.Collengemst51BindingSource
-        Me.maineme_chi_edu_college_mno6.DisplayMember = "collenge_name"
-        Me.maineme_chi_edu_college_mno6.FormattingEnabled = True
-        Me.maineme_chi_edu_college_mno6.Location = New System.Drawing.Point(510, 19)
-        Me.maineme_chi_edu_college_mno6.Name = "maineme_chi_edu_college_mno6"
-        Me.maineme_chi_edu_college_mno6.Size = New System.Drawing.Size(100, 20)
-        Me.maineme_chi_edu_college_mno6.TabIndex = 4
-        Me.maineme_chi_edu_college_mno6.ValueMember = "collenge_name"
-        '
-        'maineme_chi_edu_high_school_mno6
-        '
-        Me.maineme_chi_edu_high_school_mno6.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_6BindingSource, "high_school_mno", True))
-        Me.maineme_chi_edu_high_school_mno6.DataSource = Me.Schoolmstme5BindingSource
-        Me.maineme_chi_edu_high_school_mno6.DisplayMember = "school_name"
-        Me.maineme_chi_edu_high_school_mno6.FormattingEnabled = True
-        Me.maineme_chi_edu_high_school_mno6.Location = New System.Drawing.Point(400, 19)
-        Me.maineme_chi_edu_high_school_mno6.Name = "maineme_chi_edu_high_school_mno6"
-        Me.maineme_chi_edu_high_school_mno6.Size = New System.Drawing.Size(100, 20)
-        Me.maineme_chi_edu_high_school_mno6.TabIndex = 5
-        Me.maineme_chi_edu_high_school_mno6.ValueMember = "school_name"
-        '
-        'maineme_chi_edu_mid_school_mno6
-        '
-        Me.maineme_chi_edu_mid_school_mno6.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_6BindingSource, "mid_school_mno", True))
-        Me.maineme_chi_edu_mid_school_mno6.DataSource = Me.Schoolmstme51BindingSource
-        Me.maineme_chi_edu_mid_school_mno6.DisplayMember = "school_name"
-        Me.maineme_chi_edu_mid_school_mno6.FormattingEnabled = True
-        Me.maineme_chi_edu_mid_school_mno6.Location = New System.Drawing.Point(290, 19)
-        Me.maineme_chi_edu_mid_school_mno6.Name = "maineme_chi_edu_mid_school_mno6"
-        Me.maineme_chi_edu_mid_school_mno6.Size = New System.Drawing.Size(100, 20)
-        Me.maineme_chi_edu_mid_school_mno6.TabIndex = 6
-        Me.maineme_chi_edu_mid_school_mno6.ValueMember = "school_name"
-        '
-        'maineme_chi_edu_ele_school_mno6
-        '
-        Me.maineme_chi_edu_ele_school_mno6.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_6BindingSource, "ele_school_mno", True))
-        Me.maineme_chi_edu_ele_school_mno6.DataSource = Me.Schoolmstme52BindingSource
-        Me.maineme_chi_edu_ele_school_mno6.DisplayMember = "school_name"
-        Me.maineme_chi_edu_ele_school_mno6.FormattingEnabled = True
-        Me.maineme_chi_edu_ele_school_mno6.Location = New System.Drawing.Point(180, 19)
-        Me.maineme_chi_edu_ele_school_mno6.Name = "maineme_chi_edu_ele_school_mno6"
-        Me.maineme_chi_edu_ele_school_mno6.Size = New System.Drawing.Size(100, 20)
-        Me.maineme_chi_edu_ele_school_mno6.TabIndex = 7
-        Me.maineme_chi_edu_ele_school_mno6.ValueMember = "school_name"
-        '
-        'maineme_chi_edu_kind_school_mno6
-        '
-        Me.maineme_chi_edu_kind_school_mno6.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_6BindingSource, "kind_school_mno", True))
-        Me.maineme_chi_edu_kind_school_mno6.DataSource = Me.Schoolmstme53BindingSource
-        Me.maineme_chi_edu_kind_school_mno6.DisplayMember = "school_name"
-        Me.maineme_chi_edu_kind_school_mno6.FormattingEnabled = True
-        Me.maineme_chi_edu_kind_school_mno6.Location = New System.Drawing.Point(70, 19)
-        Me.maineme_chi_edu_kind_school_mno6.Name = "maineme_chi_edu_kind_school_mno6"
-        Me.maineme_chi_edu_kind_school_mno6.Size = New System.Drawing.Size(100, 20)
-        Me.maineme_chi_edu_kind_school_mno6.TabIndex = 8
-        Me.maineme_chi_edu_kind_school_mno6.ValueMember = "school_name"
-        '
-        'maineme_chi_edu_school_type_label6
-        '
-        Me.maineme_chi_edu_school_type_label6.AutoSize = True
-        Me.maineme_chi_edu_school_type_label6.Location = New System.Drawing.Point(5, 24)
-        Me.maineme_chi_edu_school_type_label6.Name = "maineme_chi_edu_school_type_label6"
-        Me.maineme_chi_edu_school_type_label6.Size = New System.Drawing.Size(60, 12)
-        Me.maineme_chi_edu_school_type_label6.TabIndex = 9
-        Me.maineme_chi_edu_school_type_label6.Text = "学校種別"
-        '
-        'maineme_chi_edu_college_label6
-        '
-        Me.maineme_chi_edu_college_label6.AutoSize = True
-        Me.maineme_chi_edu_college_label6.Location = New System.Drawing.Point(510, 3)
-        Me.maineme_chi_edu_college_label6.Name = "maineme_chi_edu_college_label6"
-        Me.maineme_chi_edu_college_label6.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_college_label6.TabIndex = 10
-        Me.maineme_chi_edu_college_label6.Text = "大学"
-        '
-        'maineme_chi_edu_high_school_label6
-        '
-        Me.maineme_chi_edu_high_school_label6.AutoSize = True
-        Me.maineme_chi_edu_high_school_label6.Location = New System.Drawing.Point(400, 3)
-        Me.maineme_chi_edu_high_school_label6.Name = "maineme_chi_edu_high_school_label6"
-        Me.maineme_chi_edu_high_school_label6.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_high_school_label6.TabIndex = 11
-        Me.maineme_chi_edu_high_school_label6.Text = "高校"
-        '
-        'maineme_chi_edu_mid_school_label6
-        '
-        Me.maineme_chi_edu_mid_school_label6.AutoSize = True
-        Me.maineme_chi_edu_mid_school_label6.Location = New System.Drawing.Point(290, 3)
-        Me.maineme_chi_edu_mid_school_label6.Name = "maineme_chi_edu_mid_school_label6"
-        Me.maineme_chi_edu_mid_school_label6.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_mid_school_label6.TabIndex = 12
-        Me.maineme_chi_edu_mid_school_label6.Text = "中学校"
-        '
-        'maineme_chi_edu_ele_school_label6
-        '
-        Me.maineme_chi_edu_ele_school_label6.AutoSize = True
-        Me.maineme_chi_edu_ele_school_label6.Location = New System.Drawing.Point(180, 3)
-        Me.maineme_chi_edu_ele_school_label6.Name = "maineme_chi_edu_ele_school_label6"
-        Me.maineme_chi_edu_ele_school_label6.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_ele_school_label6.TabIndex = 13
-        Me.maineme_chi_edu_ele_school_label6.Text = "小学校"
-        '
-        'maineme_chi_edu_kind_school_label6
-        '
-        Me.maineme_chi_edu_kind_school_label6.AutoSize = True
-        Me.maineme_chi_edu_kind_school_label6.Location = New System.Drawing.Point(70, 3)
-        Me.maineme_chi_edu_kind_school_label6.Name = "maineme_chi_edu_kind_school_label6"
-        Me.maineme_chi_edu_kind_school_label6.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_kind_school_label6.TabIndex = 14
-        Me.maineme_chi_edu_kind_school_label6.Text = "幼稚園"
-        '
-        'maineme_chi_edu_all_val_panel6
-        '
-        Me.maineme_chi_edu_all_val_panel6.Controls.Add(Me.maineme_chi_edu_all_vals_label6)
-        Me.maineme_chi_edu_all_val_panel6.Controls.Add(Me.maineme_chi_edu_all_upval_label6)
-        Me.maineme_chi_edu_all_val_panel6.Location = New System.Drawing.Point(851, 74)
-        Me.maineme_chi_edu_all_val_panel6.Name = "maineme_chi_edu_all_val_panel6"
-        Me.maineme_chi_edu_all_val_panel6.Size = New System.Drawing.Size(97, 46)
-        Me.maineme_chi_edu_all_val_panel6.TabIndex = 11
-        '
-        'maineme_chi_edu_all_vals_label6
-        '
-        Me.maineme_chi_edu_all_vals_label6.AutoSize = True
-        Me.maineme_chi_edu_all_vals_label6.Location = New System.Drawing.Point(3, 3)
-        Me.maineme_chi_edu_all_vals_label6.Name = "maineme_chi_edu_all_vals_label6"
-        Me.maineme_chi_edu_all_vals_label6.Size = New System.Drawing.Size(60, 12)
-        Me.maineme_chi_edu_all_vals_label6.TabIndex = 0
-        Me.maineme_chi_edu_all_vals_label6.Text = "合計金額"
-        '
-        'maineme_chi_edu_all_upval_label6
-        '
-        Me.maineme_chi_edu_all_upval_label6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_6BindingSource, "upall_val", True))
-        Me.maineme_chi_edu_all_upval_label6.Location = New System.Drawing.Point(3, 30)
-        Me.maineme_chi_edu_all_upval_label6.Name = "maineme_chi_edu_all_upval_label6"
-        Me.maineme_chi_edu_all_upval_label6.Size = New System.Drawing.Size(80, 12)
-        Me.maineme_chi_edu_all_upval_label6.TabIndex = 1
-        '
-        'maineme_chi_edu5
-        '
-        Me.maineme_chi_edu5.Controls.Add(Me.maineme_chi_edu_grade_label5)
-        Me.maineme_chi_edu5.Controls.Add(Me.maineme_chi_edu_year_label5)
-        Me.maineme_chi_edu5.Controls.Add(Me.maineme_chi_edu_year_text5)
-        Me.maineme_chi_edu5.Controls.Add(Me.maineme_chi_edu_status_label5)
-        Me.maineme_chi_edu5.Controls.Add(Me.maineme_chi_edu_status_combo5)
-        Me.maineme_chi_edu5.Controls.Add(Me.maineme_chi_edu_fs_age_label5)
-        Me.maineme_chi_edu5.Controls.Add(Me.maineme_chi_edu_age_label5)
-        Me.maineme_chi_edu5.Controls.Add(Me.maineme_chi_edu_fsno_label5)
-        Me.maineme_chi_edu5.Controls.Add(Me.maineme_chi_edu_fsno_text5)
-        Me.maineme_chi_edu5.Controls.Add(Me.maineme_chi_edu_school_val_panel5)
-        Me.maineme_chi_edu5.Controls.Add(Me.maineme_chi_edu_school_type_panel5)
-        Me.maineme_chi_edu5.Controls.Add(Me.maineme_chi_edu_all_val_panel5)
-        Me.maineme_chi_edu5.Location = New System.Drawing.Point(6, 422)
-        Me.maineme_chi_edu5.Name = "maineme_chi_edu5"
-        Me.maineme_chi_edu5.Size = New System.Drawing.Size(957, 124)
-        Me.maineme_chi_edu5.TabIndex = 5
-        '
-        'maineme_chi_edu_grade_label5
-        '
-        Me.maineme_chi_edu_grade_label5.AutoSize = True
-        Me.maineme_chi_edu_grade_label5.Location = New System.Drawing.Point(413, 8)
-        Me.maineme_chi_edu_grade_label5.Name = "maineme_chi_edu_grade_label5"
-        Me.maineme_chi_edu_grade_label5.Size = New System.Drawing.Size(30, 12)
-        Me.maineme_chi_edu_grade_label5.TabIndex = 0
-        Me.maineme_chi_edu_grade_label5.Text = "年生"
-        '
-        'maineme_chi_edu_year_label5
-        '
-        Me.maineme_chi_edu_year_label5.AutoSize = True
-        Me.maineme_chi_edu_year_label5.Location = New System.Drawing.Point(351, 8)
-        Me.maineme_chi_edu_year_label5.Name = "maineme_chi_edu_year_label5"
-        Me.maineme_chi_edu_year_label5.Size = New System.Drawing.Size(30, 12)
-        Me.maineme_chi_edu_year_label5.TabIndex = 1
-        Me.maineme_chi_edu_year_label5.Text = "学年"
-        '
-        'maineme_chi_edu_year_text5
-        '
-        Me.maineme_chi_edu_year_text5.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_5BindingSource, "sch_status_grade", True))
-        Me.maineme_chi_edu_year_text5.Location = New System.Drawing.Point(387, 8)
-        Me.maineme_chi_edu_year_text5.Name = "maineme_chi_edu_year_text5"
-        Me.maineme_chi_edu_year_text5.Size = New System.Drawing.Size(20, 12)
-        Me.maineme_chi_edu_year_text5.TabIndex = 2
-        '
-        'maineme_chi_edu_status_label5
-        '
-        Me.maineme_chi_edu_status_label5.AutoSize = True
-        Me.maineme_chi_edu_status_label5.Location = New System.Drawing.Point(229, 8)
-        Me.maineme_chi_edu_status_label5.Name = "maineme_chi_edu_status_label5"
-        Me.maineme_chi_edu_status_label5.Size = New System.Drawing.Size(50, 12)
-        Me.maineme_chi_edu_status_label5.TabIndex = 3
-        Me.maineme_chi_edu_status_label5.Text = "就学状況"
-        '
-        'maineme_chi_edu_status_combo5
-        '
-        Me.maineme_chi_edu_status_combo5.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_5BindingSource, "sch_status_mno", True))
-        Me.maineme_chi_edu_status_combo5.Location = New System.Drawing.Point(285, 8)
-        Me.maineme_chi_edu_status_combo5.Name = "maineme_chi_edu_status_combo5"
-        Me.maineme_chi_edu_status_combo5.Size = New System.Drawing.Size(60, 12)
-        Me.maineme_chi_edu_status_combo5.TabIndex = 4
-        '
-        'maineme_chi_edu_fs_age_label5
-        '
-        Me.maineme_chi_edu_fs_age_label5.AutoSize = True
-        Me.maineme_chi_edu_fs_age_label5.Location = New System.Drawing.Point(183, 8)
-        Me.maineme_chi_edu_fs_age_label5.Name = "maineme_chi_edu_fs_age_label5"
-        Me.maineme_chi_edu_fs_age_label5.Size = New System.Drawing.Size(40, 12)
-        Me.maineme_chi_edu_fs_age_label5.TabIndex = 5
-        '
-        'maineme_chi_edu_age_label5
-        '
-        Me.maineme_chi_edu_age_label5.AutoSize = True
-        Me.maineme_chi_edu_age_label5.Location = New System.Drawing.Point(147, 8)
-        Me.maineme_chi_edu_age_label5.Name = "maineme_chi_edu_age_label5"
-        Me.maineme_chi_edu_age_label5.Size = New System.Drawing.Size(30, 12)
-        Me.maineme_chi_edu_age_label5.TabIndex = 6
-        Me.maineme_chi_edu_age_label5.Text = "年齢"
-        '
-        'maineme_chi_edu_fsno_label5
-        '
-        Me.maineme_chi_edu_fsno_label5.AutoSize = True
-        Me.maineme_chi_edu_fsno_label5.Location = New System.Drawing.Point(5, 8)
-        Me.maineme_chi_edu_fsno_label5.Name = "maineme_chi_edu_fsno_label5"
-        Me.maineme_chi_edu_fsno_label5.Size = New System.Drawing.Size(40, 12)
-        Me.maineme_chi_edu_fsno_label5.TabIndex = 7
-        Me.maineme_chi_edu_fsno_label5.Text = "お子様"
-        '
-        'maineme_chi_edu_fsno_text5
-        '
-        Me.maineme_chi_edu_fsno_text5.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_5BindingSource, "child_edu_fs_no", True))
-        Me.maineme_chi_edu_fsno_text5.Location = New System.Drawing.Point(51, 8)
-        Me.maineme_chi_edu_fsno_text5.Name = "maineme_chi_edu_fsno_text5"
-        Me.maineme_chi_edu_fsno_text5.Size = New System.Drawing.Size(90, 12)
-        Me.maineme_chi_edu_fsno_text5.TabIndex = 8
-        '
-        'maineme_chi_edu_school_val_panel5
-        '
-        Me.maineme_chi_edu_school_val_panel5.Controls.Add(Me.maineme_chi_edu_mid_school_val5)
-        Me.maineme_chi_edu_school_val_panel5.Controls.Add(Me.maineme_chi_edu_kind_school_val5)
-        Me.maineme_chi_edu_school_val_panel5.Controls.Add(Me.maineme_chi_edu_colleges_val_label5)
-        Me.maineme_chi_edu_school_val_panel5.Controls.Add(Me.maineme_chi_edu_college_val_det_btn5)
-        Me.maineme_chi_edu_school_val_panel5.Controls.Add(Me.maineme_chi_edu_college_val_label5)
-        Me.maineme_chi_edu_school_val_panel5.Controls.Add(Me.maineme_chi_edu_high_val_det_btn5)
-        Me.maineme_chi_edu_school_val_panel5.Controls.Add(Me.maineme_chi_edu_high_val_label5)
-        Me.maineme_chi_edu_school_val_panel5.Controls.Add(Me.maineme_chi_edu_mid_val_det_btn5)
-        Me.maineme_chi_edu_school_val_panel5.Controls.Add(Me.maineme_chi_edu_mid_val_label5)
-        Me.maineme_chi_edu_school_val_panel5.Controls.Add(Me.maineme_chi_edu_ele_val_det_btn5)
-        Me.maineme_chi_edu_school_val_panel5.Controls.Add(Me.maineme_chi_edu_ele_val_label5)
-        Me.maineme_chi_edu_school_val_panel5.Controls.Add(Me.maineme_chi_edu_kind_val_det_btn5)
-        Me.maineme_chi_edu_school_val_panel5.Controls.Add(Me.maineme_chi_edu_kind_val_label5)
-        Me.maineme_chi_edu_school_val_panel5.Controls.Add(Me.maineme_chi_edu_school_val_label5)
-        Me.maineme_chi_edu_school_val_panel5.Controls.Add(Me.maineme_chi_edu_all_val_label5)
-        Me.maineme_chi_edu_school_val_panel5.Controls.Add(Me.maineme_chi_edu_ele_school_val5)
-        Me.maineme_chi_edu_school_val_panel5.Controls.Add(Me.maineme_chi_edu_high_school_val5)
-        Me.maineme_chi_edu_school_val_panel5.Controls.Add(Me.maineme_chi_edu_college_school_val5)
-        Me.maineme_chi_edu_school_val_panel5.Controls.Add(Me.maineme_chi_edu_school_test_val_btn5)
-        Me.maineme_chi_edu_school_val_panel5.Location = New System.Drawing.Point(3, 74)
-        Me.maineme_chi_edu_school_val_panel5.Name = "maineme_chi_edu_school_val_panel5"
-        Me.maineme_chi_edu_school_val_panel5.Size = New System.Drawing.Size(845, 46)
-        Me.maineme_chi_edu_school_val_panel5.TabIndex = 9
-        '
-        'maineme_chi_edu_mid_school_val5
-        '
-        Me.maineme_chi_edu_mid_school_val5.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_5BindingSource, "mid_school_val", True))
-        Me.maineme_chi_edu_mid_school_val5.Location = New System.Drawing.Point(290, 19)
-        Me.maineme_chi_edu_mid_school_val5.Name = "maineme_chi_edu_mid_school_val5"
-        Me.maineme_chi_edu_mid_school_val5.Size = New System.Drawing.Size(58, 19)
-        Me.maineme_chi_edu_mid_school_val5.TabIndex = 0
-        '
-        'maineme_chi_edu_kind_school_val5
-        '
-        Me.maineme_chi_edu_kind_school_val5.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_5BindingSource, "kind_school_val", True))
-        Me.maineme_chi_edu_kind_school_val5.Location = New System.Drawing.Point(70, 19)
-        Me.maineme_chi_edu_kind_school_val5.Name = "maineme_chi_edu_kind_school_val5"
-        Me.maineme_chi_edu_kind_school_val5.Size = New System.Drawing.Size(58, 19)
-        Me.maineme_chi_edu_kind_school_val5.TabIndex = 1
-        '
-        'maineme_chi_edu_colleges_val_label5
-        '
-        Me.maineme_chi_edu_colleges_val_label5.AutoSize = True
-        Me.maineme_chi_edu_colleges_val_label5.Location = New System.Drawing.Point(620, 3)
-        Me.maineme_chi_edu_colleges_val_label5.Name = "maineme_chi_edu_colleges_val_label5"
-        Me.maineme_chi_edu_colleges_val_label5.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_colleges_val_label5.TabIndex = 2
-        Me.maineme_chi_edu_colleges_val_label5.Text = "大学等"
-        '
-        'maineme_chi_edu_college_val_det_btn5
-        '
-        Me.maineme_chi_edu_college_val_det_btn5.Location = New System.Drawing.Point(570, 18)
-        Me.maineme_chi_edu_college_val_det_btn5.Name = "maineme_chi_edu_college_val_det_btn5"
-        Me.maineme_chi_edu_college_val_det_btn5.Size = New System.Drawing.Size(40, 21)
-        Me.maineme_chi_edu_college_val_det_btn5.TabIndex = 3
-        Me.maineme_chi_edu_college_val_det_btn5.Text = "詳細"
-        Me.maineme_chi_edu_college_val_det_btn5.UseVisualStyleBackColor = True
-        '
-        'maineme_chi_edu_college_val_label5
-        '
-        Me.maineme_chi_edu_college_val_label5.AutoSize = True
-        Me.maineme_chi_edu_college_val_label5.Location = New System.Drawing.Point(510, 3)
-        Me.maineme_chi_edu_college_val_label5.Name = "maineme_chi_edu_college_val_label5"
-        Me.maineme_chi_edu_college_val_label5.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_college_val_label5.TabIndex = 4
-        Me.maineme_chi_edu_college_val_label5.Text = "大学"
-        '
-        'maineme_chi_edu_high_val_det_btn5
-        '
-        Me.maineme_chi_edu_high_val_det_btn5.Location = New System.Drawing.Point(460, 18)
-        Me.maineme_chi_edu_high_val_det_btn5.Name = "maineme_chi_edu_high_val_det_btn5"
-        Me.maineme_chi_edu_high_val_det_btn5.Size = New System.Drawing.Size(40, 21)
-        Me.maineme_chi_edu_high_val_det_btn5.TabIndex = 5
-        Me.maineme_chi_edu_high_val_det_btn5.Text = "詳細"
-        Me.maineme_chi_edu_high_val_det_btn5.UseVisualStyleBackColor = True
-        '
-        'maineme_chi_edu_high_val_label5
-        '
-        Me.maineme_chi_edu_high_val_label5.AutoSize = True
-        Me.maineme_chi_edu_high_val_label5.Location = New System.Drawing.Point(400, 3)
-        Me.maineme_chi_edu_high_val_label5.Name = "maineme_chi_edu_high_val_label5"
-        Me.maineme_chi_edu_high_val_label5.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_high_val_label5.TabIndex = 6
-        Me.maineme_chi_edu_high_val_label5.Text = "高校"
-        '
-        'maineme_chi_edu_mid_val_det_btn5
-        '
-        Me.maineme_chi_edu_mid_val_det_btn5.Location = New System.Drawing.Point(350, 18)
-        Me.maineme_chi_edu_mid_val_det_btn5.Name = "maineme_chi_edu_mid_val_det_btn5"
-        Me.maineme_chi_edu_mid_val_det_btn5.Size = New System.Drawing.Size(40, 21)
-        Me.maineme_chi_edu_mid_val_det_btn5.TabIndex = 7
-        Me.maineme_chi_edu_mid_val_det_btn5.Text = "詳細"
-        Me.maineme_chi_edu_mid_val_det_btn5.UseVisualStyleBackColor = True
-        '
-        'maineme_chi_edu_mid_val_label5
-        '
-        Me.maineme_chi_edu_mid_val_label5.AutoSize = True
-        Me.maineme_chi_edu_mid_val_label5.Location = New System.Drawing.Point(290, 3)
-        Me.maineme_chi_edu_mid_val_label5.Name = "maineme_chi_edu_mid_val_label5"
-        Me.maineme_chi_edu_mid_val_label5.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_mid_val_label5.TabIndex = 8
-        Me.maineme_chi_edu_mid_val_label5.Text = "中学校"
-        '
-        'maineme_chi_edu_ele_val_det_btn5
-        '
-        Me.maineme_chi_edu_ele_val_det_btn5.Location = New System.Drawing.Point(240, 18)
-        Me.maineme_chi_edu_ele_val_det_btn5.Name = "maineme_chi_edu_ele_val_det_btn5"
-        Me.maineme_chi_edu_ele_val_det_btn5.Size = New System.Drawing.Size(40, 21)
-        Me.maineme_chi_edu_ele_val_det_btn5.TabIndex = 9
-        Me.maineme_chi_edu_ele_val_det_btn5.Text = "詳細"
-        Me.maineme_chi_edu_ele_val_det_btn5.UseVisualStyleBackColor = True
-        '
-        'maineme_chi_edu_ele_val_label5
-        '
-        Me.maineme_chi_edu_ele_val_label5.AutoSize = True
-        Me.maineme_chi_edu_ele_val_label5.Location = New System.Drawing.Point(180, 3)
-        Me.maineme_chi_edu_ele_val_label5.Name = "maineme_chi_edu_ele_val_label5"
-        Me.maineme_chi_edu_ele_val_label5.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_ele_val_label5.TabIndex = 10
-        Me.maineme_chi_edu_ele_val_label5.Text = "小学校"
-        '
-        'maineme_chi_edu_kind_val_det_btn5
-        '
-        Me.maineme_chi_edu_kind_val_det_btn5.Location = New System.Drawing.Point(130, 18)
-        Me.maineme_chi_edu_kind_val_det_btn5.Name = "maineme_chi_edu_kind_val_det_btn5"
-        Me.maineme_chi_edu_kind_val_det_btn5.Size = New System.Drawing.Size(40, 21)
-        Me.maineme_chi_edu_kind_val_det_btn5.TabIndex = 11
-        Me.maineme_chi_edu_kind_val_det_btn5.Text = "詳細"
-        Me.maineme_chi_edu_kind_val_det_btn5.UseVisualStyleBackColor = True
-        '
-        'maineme_chi_edu_kind_val_label5
-        '
-        Me.maineme_chi_edu_kind_val_label5.AutoSize = True
-        Me.maineme_chi_edu_kind_val_label5.Location = New System.Drawing.Point(70, 3)
-        Me.maineme_chi_edu_kind_val_label5.Name = "maineme_chi_edu_kind_val_label5"
-        Me.maineme_chi_edu_kind_val_label5.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_kind_val_label5.TabIndex = 12
-        Me.maineme_chi_edu_kind_val_label5.Text = "幼稚園"
-        '
-        'maineme_chi_edu_school_val_label5
-        '
-        Me.maineme_chi_edu_school_val_label5.AutoSize = True
-        Me.maineme_chi_edu_school_val_label5.Location = New System.Drawing.Point(5, 24)
-        Me.maineme_chi_edu_school_val_label5.Name = "maineme_chi_edu_school_val_label5"
-        Me.maineme_chi_edu_school_val_label5.Size = New System.Drawing.Size(60, 12)
-        Me.maineme_chi_edu_school_val_label5.TabIndex = 13
-        Me.maineme_chi_edu_school_val_label5.Text = "教育費"
-        '
-        'maineme_chi_edu_all_val_label5
-        '
-        Me.maineme_chi_edu_all_val_label5.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_5BindingSource, "all_val", True))
-        Me.maineme_chi_edu_all_val_label5.Location = New System.Drawing.Point(3, 17)
-        Me.maineme_chi_edu_all_val_label5.Name = "maineme_chi_edu_all_val_label5"
-        Me.maineme_chi_edu_all_val_label5.Size = New System.Drawing.Size(80, 12)
-        Me.maineme_chi_edu_all_val_label5.TabIndex = 14
-        '
-        'maineme_chi_edu_ele_school_val5
-        '
-        Me.maineme_chi_edu_ele_school_val5.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_5BindingSource, "ele_school_val", True))
-        Me.maineme_chi_edu_ele_school_val5.Location = New System.Drawing.Point(180, 19)
-        Me.maineme_chi_edu_ele_school_val5.Name = "maineme_chi_edu_ele_school_val5"
-        Me.maineme_chi_edu_ele_school_val5.Size = New System.Drawing.Size(58, 19)
-        Me.maineme_chi_edu_ele_school_val5.TabIndex = 15
-        '
-        'maineme_chi_edu_high_school_val5
-        '
-        Me.maineme_chi_edu_high_school_val5.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_5BindingSource, "high_school_val", True))
-        Me.maineme_chi_edu_high_school_val5.Location = New System.Drawing.Point(400, 19)
-        Me.maineme_chi_edu_high_school_val5.Name = "maineme_chi_edu_high_school_val5"
-        Me.maineme_chi_edu_high_school_val5.Size = New System.Drawing.Size(58, 19)
-        Me.maineme_chi_edu_high_school_val5.TabIndex = 16
-        '
-        'maineme_chi_edu_college_school_val5
-        '
-        Me.maineme_chi_edu_college_school_val5.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_5BindingSource, "univ_school_val", True))
-        Me.maineme_chi_edu_college_school_val5.Location = New System.Drawing.Point(510, 19)
-        Me.maineme_chi_edu_college_school_val5.Name = "maineme_chi_edu_college_school_val5"
-        Me.maineme_chi_edu_college_school_val5.Size = New System.Drawing.Size(58, 19)
-        Me.maineme_chi_edu_college_school_val5.TabIndex = 17
-        '
-        'maineme_chi_edu_school_test_val_btn5
-        '
-        Me.maineme_chi_edu_school_test_val_btn5.Location = New System.Drawing.Point(620, 17)
-        Me.maineme_chi_edu_school_test_val_btn5.Name = "maineme_chi_edu_school_test_val_btn5"
-        Me.maineme_chi_edu_school_test_val_btn5.Size = New System.Drawing.Size(100, 23)
-        Me.maineme_chi_edu_school_test_val_btn5.TabIndex = 18
-        Me.maineme_chi_edu_school_test_val_btn5.Text = "教育費参考資料"
-        Me.maineme_chi_edu_school_test_val_btn5.UseVisualStyleBackColor = True
-        '
-        'maineme_chi_edu_school_type_panel5
-        '
-        Me.maineme_chi_edu_school_type_panel5.Controls.Add(Me.maineme_chi_edu_area_mno5)
-        Me.maineme_chi_edu_school_type_panel5.Controls.Add(Me.maineme_chi_edu_area_label5)
-        Me.maineme_chi_edu_school_type_panel5.Controls.Add(Me.maineme_chi_edu_study_mno5)
-        Me.maineme_chi_edu_school_type_panel5.Controls.Add(Me.maineme_chi_edu_colleges_label5)
-        Me.maineme_chi_edu_school_type_panel5.Controls.Add(Me.maineme_chi_edu_college_mno5)
-        Me.maineme_chi_edu_school_type_panel5.Controls.Add(Me.maineme_chi_edu_high_school_mno5)
-        Me.maineme_chi_edu_school_type_panel5.Controls.Add(Me.maineme_chi_edu_mid_school_mno5)
-        Me.maineme_chi_edu_school_type_panel5.Controls.Add(Me.maineme_chi_edu_ele_school_mno5)
-        Me.maineme_chi_edu_school_type_panel5.Controls.Add(Me.maineme_chi_edu_kind_school_mno5)
-        Me.maineme_chi_edu_school_type_panel5.Controls.Add(Me.maineme_chi_edu_school_type_label5)
-        Me.maineme_chi_edu_school_type_panel5.Controls.Add(Me.maineme_chi_edu_college_label5)
-        Me.maineme_chi_edu_school_type_panel5.Controls.Add(Me.maineme_chi_edu_high_school_label5)
-        Me.maineme_chi_edu_school_type_panel5.Controls.Add(Me.maineme_chi_edu_mid_school_label5)
-        Me.maineme_chi_edu_school_type_panel5.Controls.Add(Me.maineme_chi_edu_ele_school_label5)
-        Me.maineme_chi_edu_school_type_panel5.Controls.Add(Me.maineme_chi_edu_kind_school_label5)
-        Me.maineme_chi_edu_school_type_panel5.Location = New System.Drawing.Point(3, 26)
-        Me.maineme_chi_edu_school_type_panel5.Name = "maineme_chi_edu_school_type_panel5"
-        Me.maineme_chi_edu_school_type_panel5.Size = New System.Drawing.Size(947, 46)
-        Me.maineme_chi_edu_school_type_panel5.TabIndex = 10
-        '
-        'maineme_chi_edu_area_mno5
-        '
-        Me.maineme_chi_edu_area_mno5.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_5BindingSource, "area_mno", True))
-        Me.maineme_chi_edu_area_mno5.DataSource = Me.Areamst41BindingSource
-        Me.maineme_chi_edu_area_mno5.DisplayMember = "area_name"
-        Me.maineme_chi_edu_area_mno5.FormattingEnabled = True
-        Me.maineme_chi_edu_area_mno5.Location = New System.Drawing.Point(730, 19)
-        Me.maineme_chi_edu_area_mno5.Name = "maineme_chi_edu_area_mno5"
-        Me.maineme_chi_edu_area_mno5.Size = New System.Drawing.Size(100, 20)
-        Me.maineme_chi_edu_area_mno5.TabIndex = 0
-        Me.maineme_chi_edu_area_mno5.ValueMember = "area_name"
-        '
-        'maineme_chi_edu_area_label5
-        '
-        Me.maineme_chi_edu_area_label5.AutoSize = True
-        Me.maineme_chi_edu_area_label5.Location = New System.Drawing.Point(730, 3)
-        Me.maineme_chi_edu_area_label5.Name = "maineme_chi_edu_area_label5"
-        Me.maineme_chi_edu_area_label5.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_area_label5.TabIndex = 1
-        Me.maineme_chi_edu_area_label5.Text = "住まい"
-        '
-        'maineme_chi_edu_study_mno5
-        '
-        Me.maineme_chi_edu_study_mno5.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_5BindingSource, "study_mno", True))
-        Me.maineme_chi_edu_study_mno5.DataSource = Me.Studymst41BindingSource
-        Me.maineme_chi_edu_study_mno5.DisplayMember = "study_name"
-        Me.maineme_chi_edu_study_mno5.FormattingEnabled = True
-        Me.maineme_chi_edu_study_mno5.Location = New System.Drawing.Point(620, 19)
-        Me.maineme_chi_edu_study_mno5.Name = "maineme_chi_edu_study_mno5"
-        Me.maineme_chi_edu_study_mno5.Size = New System.Drawing.Size(100, 20)
-        Me.maineme_chi_edu_study_mno5.TabIndex = 2
-        Me.maineme_chi_edu_study_mno5.ValueMember = "study_name"
-        '
-        'maineme_chi_edu_colleges_label5
-        '
-        Me.maineme_chi_edu_colleges_label5.AutoSize = True
-        Me.maineme_chi_edu_colleges_label5.Location = New System.Drawing.Point(620, 3)
-        Me.maineme_chi_edu_colleges_label5.Name = "maineme_chi_edu_colleges_label5"
-        Me.maineme_chi_edu_colleges_label5.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_colleges_label5.TabIndex = 3
-        Me.maineme_chi_edu_colleges_label5.Text = "学部"
-        '
-        'maineme_chi_edu_college_mno5
-        '
-        Me.maineme_chi_edu_college_mno5.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_5BindingSource, "collenge_mno", True))
-        Me.maineme_chi_edu_college_mno5.DataSource = Me.Collengemst41BindingSource
-        Me.maineme_chi_edu_college_mno5.DisplayMember = "collenge_name"
-        Me.maineme_chi_edu_college_mno5.FormattingEnabled = True
-        Me.maineme_chi_edu_college_mno5.Location = New System.Drawing.Point(510, 19)
-        Me.maineme_chi_edu_college_mno5.Name = "maineme_chi_edu_college_mno5"
-        Me.maineme_chi_edu_college_mno5.Size = New System.Drawing.Size(100, 20)
-        Me.maineme_chi_edu_college_mno5.TabIndex = 4
-        Me.maineme_chi_edu_college_mno5.ValueMember = "collenge_name"
-        '
-        'maineme_chi_edu_high_school_mno5
-        '
-        Me.maineme_chi_edu_high_school_mno5.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_5BindingSource, "high_school_mno", True))
-        Me.maineme_chi_edu_high_school_mno5.DataSource = Me.Schoolmstme4BindingSource
-        Me.maineme_chi_edu_high_school_mno5.DisplayMember = "school_name"
-        Me.maineme_chi_edu_high_school_mno5.FormattingEnabled = True
-        Me.maineme_chi_edu_high_school_mno5.Location = New System.Drawing.Point(400, 19)
-        Me.maineme_chi_edu_high_school_mno5.Name = "maineme_chi_edu_high_school_mno5"
-        Me.maineme_chi_edu_high_school_mno5.Size = New System.Drawing.Size(100, 20)
-        Me.maineme_chi_edu_high_school_mno5.TabIndex = 5
-        Me.maineme_chi_edu_high_school_mno5.ValueMember = "school_name"
-        '
-        'maineme_chi_edu_mid_school_mno5
-        '
-        Me.maineme_chi_edu_mid_school_mno5.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_5BindingSource, "mid_school_mno", True))
-        Me.maineme_chi_edu_mid_school_mno5.DataSource = Me.Schoolmstme41BindingSource
-        Me.maineme_chi_edu_mid_school_mno5.DisplayMember = "school_name"
-        Me.maineme_chi_edu_mid_school_mno5.FormattingEnabled = True
-        Me.maineme_chi_edu_mid_school_mno5.Location = New System.Drawing.Point(290, 19)
-        Me.maineme_chi_edu_mid_school_mno5.Name = "maineme_chi_edu_mid_school_mno5"
-        Me.maineme_chi_edu_mid_school_mno5.Size = New System.Drawing.Size(100, 20)
-        Me.maineme_chi_edu_mid_school_mno5.TabIndex = 6
-        Me.maineme_chi_edu_mid_school_mno5.ValueMember = "school_name"
-        '
-        'maineme_chi_edu_ele_school_mno5
-        '
-        Me.maineme_chi_edu_ele_school_mno5.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_5BindingSource, "ele_school_mno", True))
-        Me.maineme_chi_edu_ele_school_mno5.DataSource = Me.Schoolmstme42BindingSource
-        Me.maineme_chi_edu_ele_school_mno5.DisplayMember = "school_name"
-        Me.maineme_chi_edu_ele_school_mno5.FormattingEnabled = True
-        Me.maineme_chi_edu_ele_school_mno5.Location = New System.Drawing.Point(180, 19)
-        Me.maineme_chi_edu_ele_school_mno5.Name = "maineme_chi_edu_ele_school_mno5"
-        Me.maineme_chi_edu_ele_school_mno5.Size = New System.Drawing.Size(100, 20)
-        Me.maineme_chi_edu_ele_school_mno5.TabIndex = 7
-        Me.maineme_chi_edu_ele_school_mno5.ValueMember = "school_name"
-        '
-        'maineme_chi_edu_kind_school_mno5
-        '
-        Me.maineme_chi_edu_kind_school_mno5.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_5BindingSource, "kind_school_mno", True))
-        Me.maineme_chi_edu_kind_school_mno5.DataSource = Me.Schoolmstme43BindingSource
-        Me.maineme_chi_edu_kind_school_mno5.DisplayMember = "school_name"
-        Me.maineme_chi_edu_kind_school_mno5.FormattingEnabled = True
-        Me.maineme_chi_edu_kind_school_mno5.Location = New System.Drawing.Point(70, 19)
-        Me.maineme_chi_edu_kind_school_mno5.Name = "maineme_chi_edu_kind_school_mno5"
-        Me.maineme_chi_edu_kind_school_mno5.Size = New System.Drawing.Size(100, 20)
-        Me.maineme_chi_edu_kind_school_mno5.TabIndex = 8
-        Me.maineme_chi_edu_kind_school_mno5.ValueMember = "school_name"
-        '
-        'maineme_chi_edu_school_type_label5
-        '
-        Me.maineme_chi_edu_school_type_label5.AutoSize = True
-        Me.maineme_chi_edu_school_type_label5.Location = New System.Drawing.Point(5, 24)
-        Me.maineme_chi_edu_school_type_label5.Name = "maineme_chi_edu_school_type_label5"
-        Me.maineme_chi_edu_school_type_label5.Size = New System.Drawing.Size(60, 12)
-        Me.maineme_chi_edu_school_type_label5.TabIndex = 9
-        Me.maineme_chi_edu_school_type_label5.Text = "学校種別"
-        '
-        'maineme_chi_edu_college_label5
-        '
-        Me.maineme_chi_edu_college_label5.AutoSize = True
-        Me.maineme_chi_edu_college_label5.Location = New System.Drawing.Point(510, 3)
-        Me.maineme_chi_edu_college_label5.Name = "maineme_chi_edu_college_label5"
-        Me.maineme_chi_edu_college_label5.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_college_label5.TabIndex = 10
-        Me.maineme_chi_edu_college_label5.Text = "大学"
-        '
-        'maineme_chi_edu_high_school_label5
-        '
-        Me.maineme_chi_edu_high_school_label5.AutoSize = True
-        Me.maineme_chi_edu_high_school_label5.Location = New System.Drawing.Point(400, 3)
-        Me.maineme_chi_edu_high_school_label5.Name = "maineme_chi_edu_high_school_label5"
-        Me.maineme_chi_edu_high_school_label5.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_high_school_label5.TabIndex = 11
-        Me.maineme_chi_edu_high_school_label5.Text = "高校"
-        '
-        'maineme_chi_edu_mid_school_label5
-        '
-        Me.maineme_chi_edu_mid_school_label5.AutoSize = True
-        Me.maineme_chi_edu_mid_school_label5.Location = New System.Drawing.Point(290, 3)
-        Me.maineme_chi_edu_mid_school_label5.Name = "maineme_chi_edu_mid_school_label5"
-        Me.maineme_chi_edu_mid_school_label5.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_mid_school_label5.TabIndex = 12
-        Me.maineme_chi_edu_mid_school_label5.Text = "中学校"
-        '
-        'maineme_chi_edu_ele_school_label5
-        '
-        Me.maineme_chi_edu_ele_school_label5.AutoSize = True
-        Me.maineme_chi_edu_ele_school_label5.Location = New System.Drawing.Point(180, 3)
-        Me.maineme_chi_edu_ele_school_label5.Name = "maineme_chi_edu_ele_school_label5"
-        Me.maineme_chi_edu_ele_school_label5.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_ele_school_label5.TabIndex = 13
-        Me.maineme_chi_edu_ele_school_label5.Text = "小学校"
-        '
-        'maineme_chi_edu_kind_school_label5
-        '
-        Me.maineme_chi_edu_kind_school_label5.AutoSize = True
-        Me.maineme_chi_edu_kind_school_label5.Location = New System.Drawing.Point(70, 3)
-        Me.maineme_chi_edu_kind_school_label5.Name = "maineme_chi_edu_kind_school_label5"
-        Me.maineme_chi_edu_kind_school_label5.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_kind_school_label5.TabIndex = 14
-        Me.maineme_chi_edu_kind_school_label5.Text = "幼稚園"
-        '
-        'maineme_chi_edu_all_val_panel5
-        '
-        Me.maineme_chi_edu_all_val_panel5.Controls.Add(Me.maineme_chi_edu_all_vals_label5)
-        Me.maineme_chi_edu_all_val_panel5.Controls.Add(Me.maineme_chi_edu_all_upval_label5)
-        Me.maineme_chi_edu_all_val_panel5.Location = New System.Drawing.Point(851, 74)
-        Me.maineme_chi_edu_all_val_panel5.Name = "maineme_chi_edu_all_val_panel5"
-        Me.maineme_chi_edu_all_val_panel5.Size = New System.Drawing.Size(97, 46)
-        Me.maineme_chi_edu_all_val_panel5.TabIndex = 11
-        '
-        'maineme_chi_edu_all_vals_label5
-        '
-        Me.maineme_chi_edu_all_vals_label5.AutoSize = True
-        Me.maineme_chi_edu_all_vals_label5.Location = New System.Drawing.Point(3, 3)
-        Me.maineme_chi_edu_all_vals_label5.Name = "maineme_chi_edu_all_vals_label5"
-        Me.maineme_chi_edu_all_vals_label5.Size = New System.Drawing.Size(60, 12)
-        Me.maineme_chi_edu_all_vals_label5.TabIndex = 0
-        Me.maineme_chi_edu_all_vals_label5.Text = "合計金額"
-        '
-        'maineme_chi_edu_all_upval_label5
-        '
-        Me.maineme_chi_edu_all_upval_label5.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_5BindingSource, "upall_val", True))
-        Me.maineme_chi_edu_all_upval_label5.Location = New System.Drawing.Point(3, 30)
-        Me.maineme_chi_edu_all_upval_label5.Name = "maineme_chi_edu_all_upval_label5"
-        Me.maineme_chi_edu_all_upval_label5.Size = New System.Drawing.Size(80, 12)
-        Me.maineme_chi_edu_all_upval_label5.TabIndex = 1
-        '
-        'maineme_chi_edu4
-        '
-        Me.maineme_chi_edu4.Controls.Add(Me.maineme_chi_edu_grade_label4)
-        Me.maineme_chi_edu4.Controls.Add(Me.maineme_chi_edu_year_label4)
-        Me.maineme_chi_edu4.Controls.Add(Me.maineme_chi_edu_year_text4)
-        Me.maineme_chi_edu4.Controls.Add(Me.maineme_chi_edu_status_label4)
-        Me.maineme_chi_edu4.Controls.Add(Me.maineme_chi_edu_status_combo4)
-        Me.maineme_chi_edu4.Controls.Add(Me.maineme_chi_edu_fs_age_label4)
-        Me.maineme_chi_edu4.Controls.Add(Me.maineme_chi_edu_age_label4)
-        Me.maineme_chi_edu4.Controls.Add(Me.maineme_chi_edu_fsno_label4)
-        Me.maineme_chi_edu4.Controls.Add(Me.maineme_chi_edu_fsno_text4)
-        Me.maineme_chi_edu4.Controls.Add(Me.maineme_chi_edu_school_val_panel4)
-        Me.maineme_chi_edu4.Controls.Add(Me.maineme_chi_edu_school_type_panel4)
-        Me.maineme_chi_edu4.Controls.Add(Me.maineme_chi_edu_all_val_panel4)
-        Me.maineme_chi_edu4.Location = New System.Drawing.Point(6, 550)
-        Me.maineme_chi_edu4.Name = "maineme_chi_edu4"
-        Me.maineme_chi_edu4.Size = New System.Drawing.Size(957, 124)
-        Me.maineme_chi_edu4.TabIndex = 6
-        '
-        'maineme_chi_edu_grade_label4
-        '
-        Me.maineme_chi_edu_grade_label4.AutoSize = True
-        Me.maineme_chi_edu_grade_label4.Location = New System.Drawing.Point(413, 8)
-        Me.maineme_chi_edu_grade_label4.Name = "maineme_chi_edu_grade_label4"
-        Me.maineme_chi_edu_grade_label4.Size = New System.Drawing.Size(30, 12)
-        Me.maineme_chi_edu_grade_label4.TabIndex = 0
-        Me.maineme_chi_edu_grade_label4.Text = "年生"
-        '
-        'maineme_chi_edu_year_label4
-        '
-        Me.maineme_chi_edu_year_label4.AutoSize = True
-        Me.maineme_chi_edu_year_label4.Location = New System.Drawing.Point(351, 8)
-        Me.maineme_chi_edu_year_label4.Name = "maineme_chi_edu_year_label4"
-        Me.maineme_chi_edu_year_label4.Size = New System.Drawing.Size(30, 12)
-        Me.maineme_chi_edu_year_label4.TabIndex = 1
-        Me.maineme_chi_edu_year_label4.Text = "学年"
-        '
-        'maineme_chi_edu_year_text4
-        '
-        Me.maineme_chi_edu_year_text4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_4BindingSource, "sch_status_grade", True))
-        Me.maineme_chi_edu_year_text4.Location = New System.Drawing.Point(387, 8)
-        Me.maineme_chi_edu_year_text4.Name = "maineme_chi_edu_year_text4"
-        Me.maineme_chi_edu_year_text4.Size = New System.Drawing.Size(20, 12)
-        Me.maineme_chi_edu_year_text4.TabIndex = 2
-        '
-        'maineme_chi_edu_status_label4
-        '
-        Me.maineme_chi_edu_status_label4.AutoSize = True
-        Me.maineme_chi_edu_status_label4.Location = New System.Drawing.Point(229, 8)
-        Me.maineme_chi_edu_status_label4.Name = "maineme_chi_edu_status_label4"
-        Me.maineme_chi_edu_status_label4.Size = New System.Drawing.Size(50, 12)
-        Me.maineme_chi_edu_status_label4.TabIndex = 3
-        Me.maineme_chi_edu_status_label4.Text = "就学状況"
-        '
-        'maineme_chi_edu_status_combo4
-        '
-        Me.maineme_chi_edu_status_combo4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_4BindingSource, "sch_status_mno", True))
-        Me.maineme_chi_edu_status_combo4.Location = New System.Drawing.Point(285, 8)
-        Me.maineme_chi_edu_status_combo4.Name = "maineme_chi_edu_status_combo4"
-        Me.maineme_chi_edu_status_combo4.Size = New System.Drawing.Size(60, 12)
-        Me.maineme_chi_edu_status_combo4.TabIndex = 4
-        '
-        'maineme_chi_edu_fs_age_label4
-        '
-        Me.maineme_chi_edu_fs_age_label4.AutoSize = True
-        Me.maineme_chi_edu_fs_age_label4.Location = New System.Drawing.Point(183, 8)
-        Me.maineme_chi_edu_fs_age_label4.Name = "maineme_chi_edu_fs_age_label4"
-        Me.maineme_chi_edu_fs_age_label4.Size = New System.Drawing.Size(40, 12)
-        Me.maineme_chi_edu_fs_age_label4.TabIndex = 5
-        '
-        'maineme_chi_edu_age_label4
-        '
-        Me.maineme_chi_edu_age_label4.AutoSize = True
-        Me.maineme_chi_edu_age_label4.Location = New System.Drawing.Point(147, 8)
-        Me.maineme_chi_edu_age_label4.Name = "maineme_chi_edu_age_label4"
-        Me.maineme_chi_edu_age_label4.Size = New System.Drawing.Size(30, 12)
-        Me.maineme_chi_edu_age_label4.TabIndex = 6
-        Me.maineme_chi_edu_age_label4.Text = "年齢"
-        '
-        'maineme_chi_edu_fsno_label4
-        '
-        Me.maineme_chi_edu_fsno_label4.AutoSize = True
-        Me.maineme_chi_edu_fsno_label4.Location = New System.Drawing.Point(5, 8)
-        Me.maineme_chi_edu_fsno_label4.Name = "maineme_chi_edu_fsno_label4"
-        Me.maineme_chi_edu_fsno_label4.Size = New System.Drawing.Size(40, 12)
-        Me.maineme_chi_edu_fsno_label4.TabIndex = 7
-        Me.maineme_chi_edu_fsno_label4.Text = "お子様"
-        '
-        'maineme_chi_edu_fsno_text4
-        '
-        Me.maineme_chi_edu_fsno_text4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_4BindingSource, "child_edu_fs_no", True))
-        Me.maineme_chi_edu_fsno_text4.Location = New System.Drawing.Point(51, 8)
-        Me.maineme_chi_edu_fsno_text4.Name = "maineme_chi_edu_fsno_text4"
-        Me.maineme_chi_edu_fsno_text4.Size = New System.Drawing.Size(90, 12)
-        Me.maineme_chi_edu_fsno_text4.TabIndex = 8
-        '
-        'maineme_chi_edu_school_val_panel4
-        '
-        Me.maineme_chi_edu_school_val_panel4.Controls.Add(Me.maineme_chi_edu_kind_school_val4)
-        Me.maineme_chi_edu_school_val_panel4.Controls.Add(Me.maineme_chi_edu_colleges_val_label4)
-        Me.maineme_chi_edu_school_val_panel4.Controls.Add(Me.maineme_chi_edu_college_val_det_btn4)
-        Me.maineme_chi_edu_school_val_panel4.Controls.Add(Me.maineme_chi_edu_college_val_label4)
-        Me.maineme_chi_edu_school_val_panel4.Controls.Add(Me.maineme_chi_edu_high_val_det_btn4)
-        Me.maineme_chi_edu_school_val_panel4.Controls.Add(Me.maineme_chi_edu_high_val_label4)
-        Me.maineme_chi_edu_school_val_panel4.Controls.Add(Me.maineme_chi_edu_mid_val_det_btn4)
-        Me.maineme_chi_edu_school_val_panel4.Controls.Add(Me.maineme_chi_edu_mid_val_label4)
-        Me.maineme_chi_edu_school_val_panel4.Controls.Add(Me.maineme_chi_edu_ele_val_det_btn4)
-        Me.maineme_chi_edu_school_val_panel4.Controls.Add(Me.maineme_chi_edu_ele_val_label4)
-        Me.maineme_chi_edu_school_val_panel4.Controls.Add(Me.maineme_chi_edu_kind_val_det_btn4)
-        Me.maineme_chi_edu_school_val_panel4.Controls.Add(Me.maineme_chi_edu_kind_val_label4)
-        Me.maineme_chi_edu_school_val_panel4.Controls.Add(Me.maineme_chi_edu_school_val_label4)
-        Me.maineme_chi_edu_school_val_panel4.Controls.Add(Me.maineme_chi_edu_all_val_label4)
-        Me.maineme_chi_edu_school_val_panel4.Controls.Add(Me.maineme_chi_edu_ele_school_val4)
-        Me.maineme_chi_edu_school_val_panel4.Controls.Add(Me.maineme_chi_edu_mid_school_val4)
-        Me.maineme_chi_edu_school_val_panel4.Controls.Add(Me.maineme_chi_edu_high_school_val4)
-        Me.maineme_chi_edu_school_val_panel4.Controls.Add(Me.maineme_chi_edu_college_school_val4)
-        Me.maineme_chi_edu_school_val_panel4.Controls.Add(Me.maineme_chi_edu_school_test_val_btn4)
-        Me.maineme_chi_edu_school_val_panel4.Location = New System.Drawing.Point(3, 74)
-        Me.maineme_chi_edu_school_val_panel4.Name = "maineme_chi_edu_school_val_panel4"
-        Me.maineme_chi_edu_school_val_panel4.Size = New System.Drawing.Size(845, 46)
-        Me.maineme_chi_edu_school_val_panel4.TabIndex = 9
-        '
-        'maineme_chi_edu_kind_school_val4
-        '
-        Me.maineme_chi_edu_kind_school_val4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_4BindingSource, "kind_school_val", True))
-        Me.maineme_chi_edu_kind_school_val4.Location = New System.Drawing.Point(70, 19)
-        Me.maineme_chi_edu_kind_school_val4.Name = "maineme_chi_edu_kind_school_val4"
-        Me.maineme_chi_edu_kind_school_val4.Size = New System.Drawing.Size(58, 19)
-        Me.maineme_chi_edu_kind_school_val4.TabIndex = 0
-        '
-        'maineme_chi_edu_colleges_val_label4
-        '
-        Me.maineme_chi_edu_colleges_val_label4.AutoSize = True
-        Me.maineme_chi_edu_colleges_val_label4.Location = New System.Drawing.Point(620, 3)
-        Me.maineme_chi_edu_colleges_val_label4.Name = "maineme_chi_edu_colleges_val_label4"
-        Me.maineme_chi_edu_colleges_val_label4.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_colleges_val_label4.TabIndex = 1
-        Me.maineme_chi_edu_colleges_val_label4.Text = "大学等"
-        '
-        'maineme_chi_edu_college_val_det_btn4
-        '
-        Me.maineme_chi_edu_college_val_det_btn4.Location = New System.Drawing.Point(570, 18)
-        Me.maineme_chi_edu_college_val_det_btn4.Name = "maineme_chi_edu_college_val_det_btn4"
-        Me.maineme_chi_edu_college_val_det_btn4.Size = New System.Drawing.Size(40, 21)
-        Me.maineme_chi_edu_college_val_det_btn4.TabIndex = 2
-        Me.maineme_chi_edu_college_val_det_btn4.Text = "詳細"
-        Me.maineme_chi_edu_college_val_det_btn4.UseVisualStyleBackColor = True
-        '
-        'maineme_chi_edu_college_val_label4
-        '
-        Me.maineme_chi_edu_college_val_label4.AutoSize = True
-        Me.maineme_chi_edu_college_val_label4.Location = New System.Drawing.Point(510, 3)
-        Me.maineme_chi_edu_college_val_label4.Name = "maineme_chi_edu_college_val_label4"
-        Me.maineme_chi_edu_college_val_label4.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_college_val_label4.TabIndex = 3
-        Me.maineme_chi_edu_college_val_label4.Text = "大学"
-        '
-        'maineme_chi_edu_high_val_det_btn4
-        '
-        Me.maineme_chi_edu_high_val_det_btn4.Location = New System.Drawing.Point(460, 18)
-        Me.maineme_chi_edu_high_val_det_btn4.Name = "maineme_chi_edu_high_val_det_btn4"
-        Me.maineme_chi_edu_high_val_det_btn4.Size = New System.Drawing.Size(40, 21)
-        Me.maineme_chi_edu_high_val_det_btn4.TabIndex = 4
-        Me.maineme_chi_edu_high_val_det_btn4.Text = "詳細"
-        Me.maineme_chi_edu_high_val_det_btn4.UseVisualStyleBackColor = True
-        '
-        'maineme_chi_edu_high_val_label4
-        '
-        Me.maineme_chi_edu_high_val_label4.AutoSize = True
-        Me.maineme_chi_edu_high_val_label4.Location = New System.Drawing.Point(400, 3)
-        Me.maineme_chi_edu_high_val_label4.Name = "maineme_chi_edu_high_val_label4"
-        Me.maineme_chi_edu_high_val_label4.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_high_val_label4.TabIndex = 5
-        Me.maineme_chi_edu_high_val_label4.Text = "高校"
-        '
-        'maineme_chi_edu_mid_val_det_btn4
-        '
-        Me.maineme_chi_edu_mid_val_det_btn4.Location = New System.Drawing.Point(350, 18)
-        Me.maineme_chi_edu_mid_val_det_btn4.Name = "maineme_chi_edu_mid_val_det_btn4"
-        Me.maineme_chi_edu_mid_val_det_btn4.Size = New System.Drawing.Size(40, 21)
-        Me.maineme_chi_edu_mid_val_det_btn4.TabIndex = 6
-        Me.maineme_chi_edu_mid_val_det_btn4.Text = "詳細"
-        Me.maineme_chi_edu_mid_val_det_btn4.UseVisualStyleBackColor = True
-        '
-        'maineme_chi_edu_mid_val_label4
-        '
-        Me.maineme_chi_edu_mid_val_label4.AutoSize = True
-        Me.maineme_chi_edu_mid_val_label4.Location = New System.Drawing.Point(290, 3)
-        Me.maineme_chi_edu_mid_val_label4.Name = "maineme_chi_edu_mid_val_label4"
-        Me.maineme_chi_edu_mid_val_label4.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_mid_val_label4.TabIndex = 7
-        Me.maineme_chi_edu_mid_val_label4.Text = "中学校"
-        '
-        'maineme_chi_edu_ele_val_det_btn4
-        '
-        Me.maineme_chi_edu_ele_val_det_btn4.Location = New System.Drawing.Point(240, 18)
-        Me.maineme_chi_edu_ele_val_det_btn4.Name = "maineme_chi_edu_ele_val_det_btn4"
-        Me.maineme_chi_edu_ele_val_det_btn4.Size = New System.Drawing.Size(40, 21)
-        Me.maineme_chi_edu_ele_val_det_btn4.TabIndex = 8
-        Me.maineme_chi_edu_ele_val_det_btn4.Text = "詳細"
-        Me.maineme_chi_edu_ele_val_det_btn4.UseVisualStyleBackColor = True
-        '
-        'maineme_chi_edu_ele_val_label4
-        '
-        Me.maineme_chi_edu_ele_val_label4.AutoSize = True
-        Me.maineme_chi_edu_ele_val_label4.Location = New System.Drawing.Point(180, 3)
-        Me.maineme_chi_edu_ele_val_label4.Name = "maineme_chi_edu_ele_val_label4"
-        Me.maineme_chi_edu_ele_val_label4.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_ele_val_label4.TabIndex = 9
-        Me.maineme_chi_edu_ele_val_label4.Text = "小学校"
-        '
-        'maineme_chi_edu_kind_val_det_btn4
-        '
-        Me.maineme_chi_edu_kind_val_det_btn4.Location = New System.Drawing.Point(130, 18)
-        Me.maineme_chi_edu_kind_val_det_btn4.Name = "maineme_chi_edu_kind_val_det_btn4"
-        Me.maineme_chi_edu_kind_val_det_btn4.Size = New System.Drawing.Size(40, 21)
-        Me.maineme_chi_edu_kind_val_det_btn4.TabIndex = 10
-        Me.maineme_chi_edu_kind_val_det_btn4.Text = "詳細"
-        Me.maineme_chi_edu_kind_val_det_btn4.UseVisualStyleBackColor = True
-        '
-        'maineme_chi_edu_kind_val_label4
-        '
-        Me.maineme_chi_edu_kind_val_label4.AutoSize = True
-        Me.maineme_chi_edu_kind_val_label4.Location = New System.Drawing.Point(70, 3)
-        Me.maineme_chi_edu_kind_val_label4.Name = "maineme_chi_edu_kind_val_label4"
-        Me.maineme_chi_edu_kind_val_label4.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_kind_val_label4.TabIndex = 11
-        Me.maineme_chi_edu_kind_val_label4.Text = "幼稚園"
-        '
-        'maineme_chi_edu_school_val_label4
-        '
-        Me.maineme_chi_edu_school_val_label4.AutoSize = True
-        Me.maineme_chi_edu_school_val_label4.Location = New System.Drawing.Point(5, 24)
-        Me.maineme_chi_edu_school_val_label4.Name = "maineme_chi_edu_school_val_label4"
-        Me.maineme_chi_edu_school_val_label4.Size = New System.Drawing.Size(60, 12)
-        Me.maineme_chi_edu_school_val_label4.TabIndex = 12
-        Me.maineme_chi_edu_school_val_label4.Text = "教育費"
-        '
-        'maineme_chi_edu_all_val_label4
-        '
-        Me.maineme_chi_edu_all_val_label4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_4BindingSource, "all_val", True))
-        Me.maineme_chi_edu_all_val_label4.Location = New System.Drawing.Point(3, 17)
-        Me.maineme_chi_edu_all_val_label4.Name = "maineme_chi_edu_all_val_label4"
-        Me.maineme_chi_edu_all_val_label4.Size = New System.Drawing.Size(80, 12)
-        Me.maineme_chi_edu_all_val_label4.TabIndex = 13
-        '
-        'maineme_chi_edu_ele_school_val4
-        '
-        Me.maineme_chi_edu_ele_school_val4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_4BindingSource, "ele_school_val", True))
-        Me.maineme_chi_edu_ele_school_val4.Location = New System.Drawing.Point(180, 19)
-        Me.maineme_chi_edu_ele_school_val4.Name = "maineme_chi_edu_ele_school_val4"
-        Me.maineme_chi_edu_ele_school_val4.Size = New System.Drawing.Size(58, 19)
-        Me.maineme_chi_edu_ele_school_val4.TabIndex = 14
-        '
-        'maineme_chi_edu_mid_school_val4
-        '
-        Me.maineme_chi_edu_mid_school_val4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_4BindingSource, "mid_school_val", True))
-        Me.maineme_chi_edu_mid_school_val4.Location = New System.Drawing.Point(290, 19)
-        Me.maineme_chi_edu_mid_school_val4.Name = "maineme_chi_edu_mid_school_val4"
-        Me.maineme_chi_edu_mid_school_val4.Size = New System.Drawing.Size(58, 19)
-        Me.maineme_chi_edu_mid_school_val4.TabIndex = 15
-        '
-        'maineme_chi_edu_high_school_val4
-        '
-        Me.maineme_chi_edu_high_school_val4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_4BindingSource, "high_school_val", True))
-        Me.maineme_chi_edu_high_school_val4.Location = New System.Drawing.Point(400, 19)
-        Me.maineme_chi_edu_high_school_val4.Name = "maineme_chi_edu_high_school_val4"
-        Me.maineme_chi_edu_high_school_val4.Size = New System.Drawing.Size(58, 19)
-        Me.maineme_chi_edu_high_school_val4.TabIndex = 16
-        '
-        'maineme_chi_edu_college_school_val4
-        '
-        Me.maineme_chi_edu_college_school_val4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_4BindingSource, "univ_school_val", True))
-        Me.maineme_chi_edu_college_school_val4.Location = New System.Drawing.Point(510, 19)
-        Me.maineme_chi_edu_college_school_val4.Name = "maineme_chi_edu_college_school_val4"
-        Me.maineme_chi_edu_college_school_val4.Size = New System.Drawing.Size(58, 19)
-        Me.maineme_chi_edu_college_school_val4.TabIndex = 17
-        '
-        'maineme_chi_edu_school_test_val_btn4
-        '
-        Me.maineme_chi_edu_school_test_val_btn4.Location = New System.Drawing.Point(620, 17)
-        Me.maineme_chi_edu_school_test_val_btn4.Name = "maineme_chi_edu_school_test_val_btn4"
-        Me.maineme_chi_edu_school_test_val_btn4.Size = New System.Drawing.Size(100, 23)
-        Me.maineme_chi_edu_school_test_val_btn4.TabIndex = 18
-        Me.maineme_chi_edu_school_test_val_btn4.Text = "教育費参考資料"
-        Me.maineme_chi_edu_school_test_val_btn4.UseVisualStyleBackColor = True
-        '
-        'maineme_chi_edu_school_type_panel4
-        '
-        Me.maineme_chi_edu_school_type_panel4.Controls.Add(Me.maineme_chi_edu_area_mno4)
-        Me.maineme_chi_edu_school_type_panel4.Controls.Add(Me.maineme_chi_edu_area_label4)
-        Me.maineme_chi_edu_school_type_panel4.Controls.Add(Me.maineme_chi_edu_study_mno4)
-        Me.maineme_chi_edu_school_type_panel4.Controls.Add(Me.maineme_chi_edu_colleges_label4)
-        Me.maineme_chi_edu_school_type_panel4.Controls.Add(Me.maineme_chi_edu_college_mno4)
-        Me.maineme_chi_edu_school_type_panel4.Controls.Add(Me.maineme_chi_edu_high_school_mno4)
-        Me.maineme_chi_edu_school_type_panel4.Controls.Add(Me.maineme_chi_edu_mid_school_mno4)
-        Me.maineme_chi_edu_school_type_panel4.Controls.Add(Me.maineme_chi_edu_ele_school_mno4)
-        Me.maineme_chi_edu_school_type_panel4.Controls.Add(Me.maineme_chi_edu_kind_school_mno4)
-        Me.maineme_chi_edu_school_type_panel4.Controls.Add(Me.maineme_chi_edu_school_type_label4)
-        Me.maineme_chi_edu_school_type_panel4.Controls.Add(Me.maineme_chi_edu_college_label4)
-        Me.maineme_chi_edu_school_type_panel4.Controls.Add(Me.maineme_chi_edu_high_school_label4)
-        Me.maineme_chi_edu_school_type_panel4.Controls.Add(Me.maineme_chi_edu_mid_school_label4)
-        Me.maineme_chi_edu_school_type_panel4.Controls.Add(Me.maineme_chi_edu_ele_school_label4)
-        Me.maineme_chi_edu_school_type_panel4.Controls.Add(Me.maineme_chi_edu_kind_school_label4)
-        Me.maineme_chi_edu_school_type_panel4.Location = New System.Drawing.Point(3, 26)
-        Me.maineme_chi_edu_school_type_panel4.Name = "maineme_chi_edu_school_type_panel4"
-        Me.maineme_chi_edu_school_type_panel4.Size = New System.Drawing.Size(947, 46)
-        Me.maineme_chi_edu_school_type_panel4.TabIndex = 10
-        '
-        'maineme_chi_edu_area_mno4
-        '
-        Me.maineme_chi_edu_area_mno4.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_4BindingSource, "area_mno", True))
-        Me.maineme_chi_edu_area_mno4.DataSource = Me.Areamst31BindingSource
-        Me.maineme_chi_edu_area_mno4.DisplayMember = "area_name"
-        Me.maineme_chi_edu_area_mno4.FormattingEnabled = True
-        Me.maineme_chi_edu_area_mno4.Location = New System.Drawing.Point(730, 19)
-        Me.maineme_chi_edu_area_mno4.Name = "maineme_chi_edu_area_mno4"
-        Me.maineme_chi_edu_area_mno4.Size = New System.Drawing.Size(100, 20)
-        Me.maineme_chi_edu_area_mno4.TabIndex = 0
-        Me.maineme_chi_edu_area_mno4.ValueMember = "area_name"
-        '
-        'maineme_chi_edu_area_label4
-        '
-        Me.maineme_chi_edu_area_label4.AutoSize = True
-        Me.maineme_chi_edu_area_label4.Location = New System.Drawing.Point(730, 3)
-        Me.maineme_chi_edu_area_label4.Name = "maineme_chi_edu_area_label4"
-        Me.maineme_chi_edu_area_label4.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_area_label4.TabIndex = 1
-        Me.maineme_chi_edu_area_label4.Text = "住まい"
-        '
-        'maineme_chi_edu_study_mno4
-        '
-        Me.maineme_chi_edu_study_mno4.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_4BindingSource, "study_mno", True))
-        Me.maineme_chi_edu_study_mno4.DataSource = Me.Studymst31BindingSource
-        Me.maineme_chi_edu_study_mno4.DisplayMember = "study_name"
-        Me.maineme_chi_edu_study_mno4.FormattingEnabled = True
-        Me.maineme_chi_edu_study_mno4.Location = New System.Drawing.Point(620, 19)
-        Me.maineme_chi_edu_study_mno4.Name = "maineme_chi_edu_study_mno4"
-        Me.maineme_chi_edu_study_mno4.Size = New System.Drawing.Size(100, 20)
-        Me.maineme_chi_edu_study_mno4.TabIndex = 2
-        Me.maineme_chi_edu_study_mno4.ValueMember = "study_name"
-        '
-        'maineme_chi_edu_colleges_label4
-        '
-        Me.maineme_chi_edu_colleges_label4.AutoSize = True
-        Me.maineme_chi_edu_colleges_label4.Location = New System.Drawing.Point(620, 3)
-        Me.maineme_chi_edu_colleges_label4.Name = "maineme_chi_edu_colleges_label4"
-        Me.maineme_chi_edu_colleges_label4.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_colleges_label4.TabIndex = 3
-        Me.maineme_chi_edu_colleges_label4.Text = "学部"
-        '
-        'maineme_chi_edu_college_mno4
-        '
-        Me.maineme_chi_edu_college_mno4.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_4BindingSource, "collenge_mno", True))
-        Me.maineme_chi_edu_college_mno4.DataSource = Me.Collengemst31BindingSource
-        Me.maineme_chi_edu_college_mno4.DisplayMember = "collenge_name"
-        Me.maineme_chi_edu_college_mno4.FormattingEnabled = True
-        Me.maineme_chi_edu_college_mno4.Location = New System.Drawing.Point(510, 19)
-        Me.maineme_chi_edu_college_mno4.Name = "maineme_chi_edu_college_mno4"
-        Me.maineme_chi_edu_college_mno4.Size = New System.Drawing.Size(100, 20)
-        Me.maineme_chi_edu_college_mno4.TabIndex = 4
-        Me.maineme_chi_edu_college_mno4.ValueMember = "collenge_name"
-        '
-        'maineme_chi_edu_high_school_mno4
-        '
-        Me.maineme_chi_edu_high_school_mno4.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_4BindingSource, "high_school_mno", True))
-        Me.maineme_chi_edu_high_school_mno4.DataSource = Me.Schoolmstme3BindingSource
-        Me.maineme_chi_edu_high_school_mno4.DisplayMember = "school_name"
-        Me.maineme_chi_edu_high_school_mno4.FormattingEnabled = True
-        Me.maineme_chi_edu_high_school_mno4.Location = New System.Drawing.Point(400, 19)
-        Me.maineme_chi_edu_high_school_mno4.Name = "maineme_chi_edu_high_school_mno4"
-        Me.maineme_chi_edu_high_school_mno4.Size = New System.Drawing.Size(100, 20)
-        Me.maineme_chi_edu_high_school_mno4.TabIndex = 5
-        Me.maineme_chi_edu_high_school_mno4.ValueMember = "school_name"
-        '
-        'maineme_chi_edu_mid_school_mno4
-        '
-        Me.maineme_chi_edu_mid_school_mno4.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_4BindingSource, "mid_school_mno", True))
-        Me.maineme_chi_edu_mid_school_mno4.DataSource = Me.Schoolmstme31BindingSource
-        Me.maineme_chi_edu_mid_school_mno4.DisplayMember = "school_name"
-        Me.maineme_chi_edu_mid_school_mno4.FormattingEnabled = True
-        Me.maineme_chi_edu_mid_school_mno4.Location = New System.Drawing.Point(290, 19)
-        Me.maineme_chi_edu_mid_school_mno4.Name = "maineme_chi_edu_mid_school_mno4"
-        Me.maineme_chi_edu_mid_school_mno4.Size = New System.Drawing.Size(100, 20)
-        Me.maineme_chi_edu_mid_school_mno4.TabIndex = 6
-        Me.maineme_chi_edu_mid_school_mno4.ValueMember = "school_name"
-        '
-        'maineme_chi_edu_ele_school_mno4
-        '
-        Me.maineme_chi_edu_ele_school_mno4.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_4BindingSource, "ele_school_mno", True))
-        Me.maineme_chi_edu_ele_school_mno4.DataSource = Me.Schoolmstme32BindingSource
-        Me.maineme_chi_edu_ele_school_mno4.DisplayMember = "school_name"
-        Me.maineme_chi_edu_ele_school_mno4.FormattingEnabled = True
-        Me.maineme_chi_edu_ele_school_mno4.Location = New System.Drawing.Point(180, 19)
-        Me.maineme_chi_edu_ele_school_mno4.Name = "maineme_chi_edu_ele_school_mno4"
-        Me.maineme_chi_edu_ele_school_mno4.Size = New System.Drawing.Size(100, 20)
-        Me.maineme_chi_edu_ele_school_mno4.TabIndex = 7
-        Me.maineme_chi_edu_ele_school_mno4.ValueMember = "school_name"
-        '
-        'maineme_chi_edu_kind_school_mno4
-        '
-        Me.maineme_chi_edu_kind_school_mno4.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_4BindingSource, "kind_school_mno", True))
-        Me.maineme_chi_edu_kind_school_mno4.DataSource = Me.Schoolmstme33BindingSource
-        Me.maineme_chi_edu_kind_school_mno4.DisplayMember = "school_name"
-        Me.maineme_chi_edu_kind_school_mno4.FormattingEnabled = True
-        Me.maineme_chi_edu_kind_school_mno4.Location = New System.Drawing.Point(70, 19)
-        Me.maineme_chi_edu_kind_school_mno4.Name = "maineme_chi_edu_kind_school_mno4"
-        Me.maineme_chi_edu_kind_school_mno4.Size = New System.Drawing.Size(100, 20)
-        Me.maineme_chi_edu_kind_school_mno4.TabIndex = 8
-        Me.maineme_chi_edu_kind_school_mno4.ValueMember = "school_name"
-        '
-        'maineme_chi_edu_school_type_label4
-        '
-        Me.maineme_chi_edu_school_type_label4.AutoSize = True
-        Me.maineme_chi_edu_school_type_label4.Location = New System.Drawing.Point(5, 24)
-        Me.maineme_chi_edu_school_type_label4.Name = "maineme_chi_edu_school_type_label4"
-        Me.maineme_chi_edu_school_type_label4.Size = New System.Drawing.Size(60, 12)
-        Me.maineme_chi_edu_school_type_label4.TabIndex = 9
-        Me.maineme_chi_edu_school_type_label4.Text = "学校種別"
-        '
-        'maineme_chi_edu_college_label4
-        '
-        Me.maineme_chi_edu_college_label4.AutoSize = True
-        Me.maineme_chi_edu_college_label4.Location = New System.Drawing.Point(510, 3)
-        Me.maineme_chi_edu_college_label4.Name = "maineme_chi_edu_college_label4"
-        Me.maineme_chi_edu_college_label4.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_college_label4.TabIndex = 10
-        Me.maineme_chi_edu_college_label4.Text = "大学"
-        '
-        'maineme_chi_edu_high_school_label4
-        '
-        Me.maineme_chi_edu_high_school_label4.AutoSize = True
-        Me.maineme_chi_edu_high_school_label4.Location = New System.Drawing.Point(400, 3)
-        Me.maineme_chi_edu_high_school_label4.Name = "maineme_chi_edu_high_school_label4"
-        Me.maineme_chi_edu_high_school_label4.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_high_school_label4.TabIndex = 11
-        Me.maineme_chi_edu_high_school_label4.Text = "高校"
-        '
-        'maineme_chi_edu_mid_school_label4
-        '
-        Me.maineme_chi_edu_mid_school_label4.AutoSize = True
-        Me.maineme_chi_edu_mid_school_label4.Location = New System.Drawing.Point(290, 3)
-        Me.maineme_chi_edu_mid_school_label4.Name = "maineme_chi_edu_mid_school_label4"
-        Me.maineme_chi_edu_mid_school_label4.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_mid_school_label4.TabIndex = 12
-        Me.maineme_chi_edu_mid_school_label4.Text = "中学校"
-        '
-        'maineme_chi_edu_ele_school_label4
-        '
-        Me.maineme_chi_edu_ele_school_label4.AutoSize = True
-        Me.maineme_chi_edu_ele_school_label4.Location = New System.Drawing.Point(180, 3)
-        Me.maineme_chi_edu_ele_school_label4.Name = "maineme_chi_edu_ele_school_label4"
-        Me.maineme_chi_edu_ele_school_label4.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_ele_school_label4.TabIndex = 13
-        Me.maineme_chi_edu_ele_school_label4.Text = "小学校"
-        '
-        'maineme_chi_edu_kind_school_label4
-        '
-        Me.maineme_chi_edu_kind_school_label4.AutoSize = True
-        Me.maineme_chi_edu_kind_school_label4.Location = New System.Drawing.Point(70, 3)
-        Me.maineme_chi_edu_kind_school_label4.Name = "maineme_chi_edu_kind_school_label4"
-        Me.maineme_chi_edu_kind_school_label4.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_kind_school_label4.TabIndex = 14
-        Me.maineme_chi_edu_kind_school_label4.Text = "幼稚園"
-        '
-        'maineme_chi_edu_all_val_panel4
-        '
-        Me.maineme_chi_edu_all_val_panel4.Controls.Add(Me.maineme_chi_edu_all_vals_label4)
-        Me.maineme_chi_edu_all_val_panel4.Controls.Add(Me.maineme_chi_edu_all_upval_label4)
-        Me.maineme_chi_edu_all_val_panel4.Location = New System.Drawing.Point(851, 74)
-        Me.maineme_chi_edu_all_val_panel4.Name = "maineme_chi_edu_all_val_panel4"
-        Me.maineme_chi_edu_all_val_panel4.Size = New System.Drawing.Size(97, 46)
-        Me.maineme_chi_edu_all_val_panel4.TabIndex = 11
-        '
-        'maineme_chi_edu_all_vals_label4
-        '
-        Me.maineme_chi_edu_all_vals_label4.AutoSize = True
-        Me.maineme_chi_edu_all_vals_label4.Location = New System.Drawing.Point(3, 3)
-        Me.maineme_chi_edu_all_vals_label4.Name = "maineme_chi_edu_all_vals_label4"
-        Me.maineme_chi_edu_all_vals_label4.Size = New System.Drawing.Size(60, 12)
-        Me.maineme_chi_edu_all_vals_label4.TabIndex = 0
-        Me.maineme_chi_edu_all_vals_label4.Text = "合計金額"
-        '
-        'maineme_chi_edu_all_upval_label4
-        '
-        Me.maineme_chi_edu_all_upval_label4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_4BindingSource, "upall_val", True))
-        Me.maineme_chi_edu_all_upval_label4.Location = New System.Drawing.Point(3, 30)
-        Me.maineme_chi_edu_all_upval_label4.Name = "maineme_chi_edu_all_upval_label4"
-        Me.maineme_chi_edu_all_upval_label4.Size = New System.Drawing.Size(80, 12)
-        Me.maineme_chi_edu_all_upval_label4.TabIndex = 1
+        'maineme_chi_edu_kind_school_label2
+        '
+        Me.maineme_chi_edu_kind_school_label2.AutoSize = True
+        Me.maineme_chi_edu_kind_school_label2.Location = New System.Drawing.Point(70, 3)
+        Me.maineme_chi_edu_kind_school_label2.Name = "maineme_chi_edu_kind_school_label2"
+        Me.maineme_chi_edu_kind_school_label2.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_kind_school_label2.TabIndex = 14
+        Me.maineme_chi_edu_kind_school_label2.Text = "幼稚園"
+        '
+        'maineme_chi_edu_all_val_panel2
+        '
+        Me.maineme_chi_edu_all_val_panel2.Controls.Add(Me.maineme_chi_edu_all_val_label2)
+        Me.maineme_chi_edu_all_val_panel2.Controls.Add(Me.maineme_chi_edu_all_upval_label2)
+        Me.maineme_chi_edu_all_val_panel2.Controls.Add(Me.maineme_chi_edu_all_vals_label2)
+        Me.maineme_chi_edu_all_val_panel2.Location = New System.Drawing.Point(851, 74)
+        Me.maineme_chi_edu_all_val_panel2.Name = "maineme_chi_edu_all_val_panel2"
+        Me.maineme_chi_edu_all_val_panel2.Size = New System.Drawing.Size(97, 46)
+        Me.maineme_chi_edu_all_val_panel2.TabIndex = 11
+        '
+        'maineme_chi_edu_all_val_label2
+        '
+        Me.maineme_chi_edu_all_val_label2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_2BindingSource, "all_val", True))
+        Me.maineme_chi_edu_all_val_label2.Location = New System.Drawing.Point(3, 17)
+        Me.maineme_chi_edu_all_val_label2.Name = "maineme_chi_edu_all_val_label2"
+        Me.maineme_chi_edu_all_val_label2.Size = New System.Drawing.Size(80, 12)
+        Me.maineme_chi_edu_all_val_label2.TabIndex = 0
+        '
+        'maineme_chi_edu_all_upval_label2
+        '
+        Me.maineme_chi_edu_all_upval_label2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_2BindingSource, "upall_val", True))
+        Me.maineme_chi_edu_all_upval_label2.Location = New System.Drawing.Point(3, 30)
+        Me.maineme_chi_edu_all_upval_label2.Name = "maineme_chi_edu_all_upval_label2"
+        Me.maineme_chi_edu_all_upval_label2.Size = New System.Drawing.Size(80, 12)
+        Me.maineme_chi_edu_all_upval_label2.TabIndex = 1
+        '
+        'maineme_chi_edu_all_vals_label2
+        '
+        Me.maineme_chi_edu_all_vals_label2.AutoSize = True
+        Me.maineme_chi_edu_all_vals_label2.Location = New System.Drawing.Point(3, 3)
+        Me.maineme_chi_edu_all_vals_label2.Name = "maineme_chi_edu_all_vals_label2"
+        Me.maineme_chi_edu_all_vals_label2.Size = New System.Drawing.Size(60, 12)
+        Me.maineme_chi_edu_all_vals_label2.TabIndex = 2
+        Me.maineme_chi_edu_all_vals_label2.Text = "合計金額"
         '
         'maineme_chi_edu3
         '
@@ -1475,10 +65,11 @@ Partial Class Form1
         Me.maineme_chi_edu3.Controls.Add(Me.maineme_chi_edu_school_val_panel3)
         Me.maineme_chi_edu3.Controls.Add(Me.maineme_chi_edu_school_type_panel3)
         Me.maineme_chi_edu3.Controls.Add(Me.maineme_chi_edu_all_val_panel3)
-        Me.maineme_chi_edu3.Location = New System.Drawing.Point(6, 678)
+        Me.maineme_chi_edu3.Dock = System.Windows.Forms.DockStyle.Top
+        Me.maineme_chi_edu3.Location = New System.Drawing.Point(6, 294)
         Me.maineme_chi_edu3.Name = "maineme_chi_edu3"
         Me.maineme_chi_edu3.Size = New System.Drawing.Size(957, 124)
-        Me.maineme_chi_edu3.TabIndex = 7
+        Me.maineme_chi_edu3.TabIndex = 4
         '
         'maineme_chi_edu_grade_label3
         '
@@ -1572,7 +163,6 @@ Partial Class Form1
         Me.maineme_chi_edu_school_val_panel3.Controls.Add(Me.maineme_chi_edu_kind_val_det_btn3)
         Me.maineme_chi_edu_school_val_panel3.Controls.Add(Me.maineme_chi_edu_kind_val_label3)
         Me.maineme_chi_edu_school_val_panel3.Controls.Add(Me.maineme_chi_edu_school_val_label3)
-        Me.maineme_chi_edu_school_val_panel3.Controls.Add(Me.maineme_chi_edu_all_val_label3)
         Me.maineme_chi_edu_school_val_panel3.Controls.Add(Me.maineme_chi_edu_ele_school_val3)
         Me.maineme_chi_edu_school_val_panel3.Controls.Add(Me.maineme_chi_edu_mid_school_val3)
         Me.maineme_chi_edu_school_val_panel3.Controls.Add(Me.maineme_chi_edu_high_school_val3)
@@ -1699,21 +289,13 @@ Partial Class Form1
         Me.maineme_chi_edu_school_val_label3.TabIndex = 12
         Me.maineme_chi_edu_school_val_label3.Text = "教育費"
         '
-        'maineme_chi_edu_all_val_label3
-        '
-        Me.maineme_chi_edu_all_val_label3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_3BindingSource, "all_val", True))
-        Me.maineme_chi_edu_all_val_label3.Location = New System.Drawing.Point(3, 17)
-        Me.maineme_chi_edu_all_val_label3.Name = "maineme_chi_edu_all_val_label3"
-        Me.maineme_chi_edu_all_val_label3.Size = New System.Drawing.Size(80, 12)
-        Me.maineme_chi_edu_all_val_label3.TabIndex = 13
-        '
         'maineme_chi_edu_ele_school_val3
         '
         Me.maineme_chi_edu_ele_school_val3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_3BindingSource, "ele_school_val", True))
         Me.maineme_chi_edu_ele_school_val3.Location = New System.Drawing.Point(180, 19)
         Me.maineme_chi_edu_ele_school_val3.Name = "maineme_chi_edu_ele_school_val3"
         Me.maineme_chi_edu_ele_school_val3.Size = New System.Drawing.Size(58, 19)
-        Me.maineme_chi_edu_ele_school_val3.TabIndex = 14
+        Me.maineme_chi_edu_ele_school_val3.TabIndex = 13
         '
         'maineme_chi_edu_mid_school_val3
         '
@@ -1721,7 +303,7 @@ Partial Class Form1
         Me.maineme_chi_edu_mid_school_val3.Location = New System.Drawing.Point(290, 19)
         Me.maineme_chi_edu_mid_school_val3.Name = "maineme_chi_edu_mid_school_val3"
         Me.maineme_chi_edu_mid_school_val3.Size = New System.Drawing.Size(58, 19)
-        Me.maineme_chi_edu_mid_school_val3.TabIndex = 15
+        Me.maineme_chi_edu_mid_school_val3.TabIndex = 14
         '
         'maineme_chi_edu_high_school_val3
         '
@@ -1729,7 +311,7 @@ Partial Class Form1
         Me.maineme_chi_edu_high_school_val3.Location = New System.Drawing.Point(400, 19)
         Me.maineme_chi_edu_high_school_val3.Name = "maineme_chi_edu_high_school_val3"
         Me.maineme_chi_edu_high_school_val3.Size = New System.Drawing.Size(58, 19)
-        Me.maineme_chi_edu_high_school_val3.TabIndex = 16
+        Me.maineme_chi_edu_high_school_val3.TabIndex = 15
         '
         'maineme_chi_edu_college_school_val3
         '
@@ -1737,14 +319,14 @@ Partial Class Form1
         Me.maineme_chi_edu_college_school_val3.Location = New System.Drawing.Point(510, 19)
         Me.maineme_chi_edu_college_school_val3.Name = "maineme_chi_edu_college_school_val3"
         Me.maineme_chi_edu_college_school_val3.Size = New System.Drawing.Size(58, 19)
-        Me.maineme_chi_edu_college_school_val3.TabIndex = 17
+        Me.maineme_chi_edu_college_school_val3.TabIndex = 16
         '
         'maineme_chi_edu_school_test_val_btn3
         '
         Me.maineme_chi_edu_school_test_val_btn3.Location = New System.Drawing.Point(620, 17)
         Me.maineme_chi_edu_school_test_val_btn3.Name = "maineme_chi_edu_school_test_val_btn3"
         Me.maineme_chi_edu_school_test_val_btn3.Size = New System.Drawing.Size(100, 23)
-        Me.maineme_chi_edu_school_test_val_btn3.TabIndex = 18
+        Me.maineme_chi_edu_school_test_val_btn3.TabIndex = 17
         Me.maineme_chi_edu_school_test_val_btn3.Text = "教育費参考資料"
         Me.maineme_chi_edu_school_test_val_btn3.UseVisualStyleBackColor = True
         '
@@ -1929,6 +511,7 @@ Partial Class Form1
         'maineme_chi_edu_all_val_panel3
         '
         Me.maineme_chi_edu_all_val_panel3.Controls.Add(Me.maineme_chi_edu_all_vals_label3)
+        Me.maineme_chi_edu_all_val_panel3.Controls.Add(Me.maineme_chi_edu_all_val_label3)
         Me.maineme_chi_edu_all_val_panel3.Controls.Add(Me.maineme_chi_edu_all_upval_label3)
         Me.maineme_chi_edu_all_val_panel3.Location = New System.Drawing.Point(851, 74)
         Me.maineme_chi_edu_all_val_panel3.Name = "maineme_chi_edu_all_val_panel3"
@@ -1944,1000 +527,2487 @@ Partial Class Form1
         Me.maineme_chi_edu_all_vals_label3.TabIndex = 0
         Me.maineme_chi_edu_all_vals_label3.Text = "合計金額"
         '
+        'maineme_chi_edu_all_val_label3
+        '
+        Me.maineme_chi_edu_all_val_label3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_3BindingSource, "all_val", True))
+        Me.maineme_chi_edu_all_val_label3.Location = New System.Drawing.Point(3, 17)
+        Me.maineme_chi_edu_all_val_label3.Name = "maineme_chi_edu_all_val_label3"
+        Me.maineme_chi_edu_all_val_label3.Size = New System.Drawing.Size(80, 12)
+        Me.maineme_chi_edu_all_val_label3.TabIndex = 1
+        '
         'maineme_chi_edu_all_upval_label3
         '
         Me.maineme_chi_edu_all_upval_label3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_3BindingSource, "upall_val", True))
         Me.maineme_chi_edu_all_upval_label3.Location = New System.Drawing.Point(3, 30)
         Me.maineme_chi_edu_all_upval_label3.Name = "maineme_chi_edu_all_upval_label3"
         Me.maineme_chi_edu_all_upval_label3.Size = New System.Drawing.Size(80, 12)
-        Me.maineme_chi_edu_all_upval_label3.TabIndex = 1
-        '
-        'maineme_chi_edu2
-        '
-        Me.maineme_chi_edu2.Controls.Add(Me.maineme_chi_edu_grade_label2)
-        Me.maineme_chi_edu2.Controls.Add(Me.maineme_chi_edu_year_label2)
-        Me.maineme_chi_edu2.Controls.Add(Me.maineme_chi_edu_year_text2)
-        Me.maineme_chi_edu2.Controls.Add(Me.maineme_chi_edu_status_label2)
-        Me.maineme_chi_edu2.Controls.Add(Me.maineme_chi_edu_status_combo2)
-        Me.maineme_chi_edu2.Controls.Add(Me.maineme_chi_edu_fs_age_label2)
-        Me.maineme_chi_edu2.Controls.Add(Me.maineme_chi_edu_age_label2)
-        Me.maineme_chi_edu2.Controls.Add(Me.maineme_chi_edu_fsno_label2)
-        Me.maineme_chi_edu2.Controls.Add(Me.maineme_chi_edu_fsno_text2)
-        Me.maineme_chi_edu2.Controls.Add(Me.maineme_chi_edu_school_val_panel2)
-        Me.maineme_chi_edu2.Controls.Add(Me.maineme_chi_edu_school_type_panel2)
-        Me.maineme_chi_edu2.Controls.Add(Me.maineme_chi_edu_all_val_panel2)
-        Me.maineme_chi_edu2.Location = New System.Drawing.Point(6, 806)
-        Me.maineme_chi_edu2.Name = "maineme_chi_edu2"
-        Me.maineme_chi_edu2.Size = New System.Drawing.Size(957, 124)
-        Me.maineme_chi_edu2.TabIndex = 8
-        '
-        'maineme_chi_edu_grade_label2
-        '
-        Me.maineme_chi_edu_grade_label2.AutoSize = True
-        Me.maineme_chi_edu_grade_label2.Location = New System.Drawing.Point(413, 8)
-        Me.maineme_chi_edu_grade_label2.Name = "maineme_chi_edu_grade_label2"
-        Me.maineme_chi_edu_grade_label2.Size = New System.Drawing.Size(30, 12)
-        Me.maineme_chi_edu_grade_label2.TabIndex = 0
-        Me.maineme_chi_edu_grade_label2.Text = "年生"
-        '
-        'maineme_chi_edu_year_label2
-        '
-        Me.maineme_chi_edu_year_label2.AutoSize = True
-        Me.maineme_chi_edu_year_label2.Location = New System.Drawing.Point(351, 8)
-        Me.maineme_chi_edu_year_label2.Name = "maineme_chi_edu_year_label2"
-        Me.maineme_chi_edu_year_label2.Size = New System.Drawing.Size(30, 12)
-        Me.maineme_chi_edu_year_label2.TabIndex = 1
-        Me.maineme_chi_edu_year_label2.Text = "学年"
-        '
-        'maineme_chi_edu_year_text2
-        '
-        Me.maineme_chi_edu_year_text2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_2BindingSource, "sch_status_grade", True))
-        Me.maineme_chi_edu_year_text2.Location = New System.Drawing.Point(387, 8)
-        Me.maineme_chi_edu_year_text2.Name = "maineme_chi_edu_year_text2"
-        Me.maineme_chi_edu_year_text2.Size = New System.Drawing.Size(20, 12)
-        Me.maineme_chi_edu_year_text2.TabIndex = 2
-        '
-        'maineme_chi_edu_status_label2
-        '
-        Me.maineme_chi_edu_status_label2.AutoSize = True
-        Me.maineme_chi_edu_status_label2.Location = New System.Drawing.Point(229, 8)
-        Me.maineme_chi_edu_status_label2.Name = "maineme_chi_edu_status_label2"
-        Me.maineme_chi_edu_status_label2.Size = New System.Drawing.Size(50, 12)
-        Me.maineme_chi_edu_status_label2.TabIndex = 3
-        Me.maineme_chi_edu_status_label2.Text = "就学状況"
-        '
-        'maineme_chi_edu_status_combo2
-        '
-        Me.maineme_chi_edu_status_combo2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_2BindingSource, "sch_status_mno", True))
-        Me.maineme_chi_edu_status_combo2.Location = New System.Drawing.Point(285, 8)
-        Me.maineme_chi_edu_status_combo2.Name = "maineme_chi_edu_status_combo2"
-        Me.maineme_chi_edu_status_combo2.Size = New System.Drawing.Size(60, 12)
-        Me.maineme_chi_edu_status_combo2.TabIndex = 4
-        '
-        'maineme_chi_edu_fs_age_label2
-        '
-        Me.maineme_chi_edu_fs_age_label2.AutoSize = True
-        Me.maineme_chi_edu_fs_age_label2.Location = New System.Drawing.Point(183, 8)
-        Me.maineme_chi_edu_fs_age_label2.Name = "maineme_chi_edu_fs_age_label2"
-        Me.maineme_chi_edu_fs_age_label2.Size = New System.Drawing.Size(40, 12)
-        Me.maineme_chi_edu_fs_age_label2.TabIndex = 5
-        '
-        'maineme_chi_edu_age_label2
-        '
-        Me.maineme_chi_edu_age_label2.AutoSize = True
-        Me.maineme_chi_edu_age_label2.Location = New System.Drawing.Point(147, 8)
-        Me.maineme_chi_edu_age_label2.Name = "maineme_chi_edu_age_label2"
-        Me.maineme_chi_edu_age_label2.Size = New System.Drawing.Size(30, 12)
-        Me.maineme_chi_edu_age_label2.TabIndex = 6
-        Me.maineme_chi_edu_age_label2.Text = "年齢"
-        '
-        'maineme_chi_edu_fsno_label2
-        '
-        Me.maineme_chi_edu_fsno_label2.AutoSize = True
-        Me.maineme_chi_edu_fsno_label2.Location = New System.Drawing.Point(5, 8)
-        Me.maineme_chi_edu_fsno_label2.Name = "maineme_chi_edu_fsno_label2"
-        Me.maineme_chi_edu_fsno_label2.Size = New System.Drawing.Size(40, 12)
-        Me.maineme_chi_edu_fsno_label2.TabIndex = 7
-        Me.maineme_chi_edu_fsno_label2.Text = "お子様"
-        '
-        'maineme_chi_edu_fsno_text2
-        '
-        Me.maineme_chi_edu_fsno_text2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_2BindingSource, "child_edu_fs_no", True))
-        Me.maineme_chi_edu_fsno_text2.Location = New System.Drawing.Point(51, 8)
-        Me.maineme_chi_edu_fsno_text2.Name = "maineme_chi_edu_fsno_text2"
-        Me.maineme_chi_edu_fsno_text2.Size = New System.Drawing.Size(90, 12)
-        Me.maineme_chi_edu_fsno_text2.TabIndex = 8
-        '
-        'maineme_chi_edu_school_val_panel2
-        '
-        Me.maineme_chi_edu_school_val_panel2.Controls.Add(Me.maineme_chi_edu_all_val_label2)
-        Me.maineme_chi_edu_school_val_panel2.Controls.Add(Me.maineme_chi_edu_ele_school_val2)
-        Me.maineme_chi_edu_school_val_panel2.Controls.Add(Me.maineme_chi_edu_kind_school_val2)
-        Me.maineme_chi_edu_school_val_panel2.Controls.Add(Me.maineme_chi_edu_colleges_val_label2)
-        Me.maineme_chi_edu_school_val_panel2.Controls.Add(Me.maineme_chi_edu_college_val_det_btn2)
-        Me.maineme_chi_edu_school_val_panel2.Controls.Add(Me.maineme_chi_edu_college_val_label2)
-        Me.maineme_chi_edu_school_val_panel2.Controls.Add(Me.maineme_chi_edu_high_val_det_btn2)
-        Me.maineme_chi_edu_school_val_panel2.Controls.Add(Me.maineme_chi_edu_high_val_label2)
-        Me.maineme_chi_edu_school_val_panel2.Controls.Add(Me.maineme_chi_edu_mid_val_det_btn2)
-        Me.maineme_chi_edu_school_val_panel2.Controls.Add(Me.maineme_chi_edu_mid_val_label2)
-        Me.maineme_chi_edu_school_val_panel2.Controls.Add(Me.maineme_chi_edu_ele_val_det_btn2)
-        Me.maineme_chi_edu_school_val_panel2.Controls.Add(Me.maineme_chi_edu_ele_val_label2)
-        Me.maineme_chi_edu_school_val_panel2.Controls.Add(Me.maineme_chi_edu_kind_val_det_btn2)
-        Me.maineme_chi_edu_school_val_panel2.Controls.Add(Me.maineme_chi_edu_kind_val_label2)
-        Me.maineme_chi_edu_school_val_panel2.Controls.Add(Me.maineme_chi_edu_school_val_label2)
-        Me.maineme_chi_edu_school_val_panel2.Controls.Add(Me.maineme_chi_edu_mid_school_val2)
-        Me.maineme_chi_edu_school_val_panel2.Controls.Add(Me.maineme_chi_edu_high_school_val2)
-        Me.maineme_chi_edu_school_val_panel2.Controls.Add(Me.maineme_chi_edu_college_school_val2)
-        Me.maineme_chi_edu_school_val_panel2.Controls.Add(Me.maineme_chi_edu_school_test_val_btn2)
-        Me.maineme_chi_edu_school_val_panel2.Location = New System.Drawing.Point(3, 74)
-        Me.maineme_chi_edu_school_val_panel2.Name = "maineme_chi_edu_school_val_panel2"
-        Me.maineme_chi_edu_school_val_panel2.Size = New System.Drawing.Size(845, 46)
-        Me.maineme_chi_edu_school_val_panel2.TabIndex = 9
-        '
-        'maineme_chi_edu_all_val_label2
-        '
-        Me.maineme_chi_edu_all_val_label2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_2BindingSource, "all_val", True))
-        Me.maineme_chi_edu_all_val_label2.Location = New System.Drawing.Point(3, 17)
-        Me.maineme_chi_edu_all_val_label2.Name = "maineme_chi_edu_all_val_label2"
-        Me.maineme_chi_edu_all_val_label2.Size = New System.Drawing.Size(80, 12)
-        Me.maineme_chi_edu_all_val_label2.TabIndex = 0
-        '
-        'maineme_chi_edu_ele_school_val2
-        '
-        Me.maineme_chi_edu_ele_school_val2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_2BindingSource, "ele_school_val", True))
-        Me.maineme_chi_edu_ele_school_val2.Location = New System.Drawing.Point(180, 19)
-        Me.maineme_chi_edu_ele_school_val2.Name = "maineme_chi_edu_ele_school_val2"
-        Me.maineme_chi_edu_ele_school_val2.Size = New System.Drawing.Size(58, 19)
-        Me.maineme_chi_edu_ele_school_val2.TabIndex = 1
-        '
-        'maineme_chi_edu_kind_school_val2
-        '
-        Me.maineme_chi_edu_kind_school_val2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_2BindingSource, "kind_school_val", True))
-        Me.maineme_chi_edu_kind_school_val2.Location = New System.Drawing.Point(70, 19)
-        Me.maineme_chi_edu_kind_school_val2.Name = "maineme_chi_edu_kind_school_val2"
-        Me.maineme_chi_edu_kind_school_val2.Size = New System.Drawing.Size(58, 19)
-        Me.maineme_chi_edu_kind_school_val2.TabIndex = 2
-        '
-        'maineme_chi_edu_colleges_val_label2
-        '
-        Me.maineme_chi_edu_colleges_val_label2.AutoSize = True
-        Me.maineme_chi_edu_colleges_val_label2.Location = New System.Drawing.Point(620, 3)
-        Me.maineme_chi_edu_colleges_val_label2.Name = "maineme_chi_edu_colleges_val_label2"
-        Me.maineme_chi_edu_colleges_val_label2.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_colleges_val_label2.TabIndex = 3
-        Me.maineme_chi_edu_colleges_val_label2.Text = "大学等"
-        '
-        'maineme_chi_edu_college_val_det_btn2
-        '
-        Me.maineme_chi_edu_college_val_det_btn2.Location = New System.Drawing.Point(570, 18)
-        Me.maineme_chi_edu_college_val_det_btn2.Name = "maineme_chi_edu_college_val_det_btn2"
-        Me.maineme_chi_edu_college_val_det_btn2.Size = New System.Drawing.Size(40, 21)
-        Me.maineme_chi_edu_college_val_det_btn2.TabIndex = 4
-        Me.maineme_chi_edu_college_val_det_btn2.Text = "詳細"
-        Me.maineme_chi_edu_college_val_det_btn2.UseVisualStyleBackColor = True
-        '
-        'maineme_chi_edu_college_val_label2
-        '
-        Me.maineme_chi_edu_college_val_label2.AutoSize = True
-        Me.maineme_chi_edu_college_val_label2.Location = New System.Drawing.Point(510, 3)
-        Me.maineme_chi_edu_college_val_label2.Name = "maineme_chi_edu_college_val_label2"
-        Me.maineme_chi_edu_college_val_label2.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_college_val_label2.TabIndex = 5
-        Me.maineme_chi_edu_college_val_label2.Text = "大学"
-        '
-        'maineme_chi_edu_high_val_det_btn2
-        '
-        Me.maineme_chi_edu_high_val_det_btn2.Location = New System.Drawing.Point(460, 18)
-        Me.maineme_chi_edu_high_val_det_btn2.Name = "maineme_chi_edu_high_val_det_btn2"
-        Me.maineme_chi_edu_high_val_det_btn2.Size = New System.Drawing.Size(40, 21)
-        Me.maineme_chi_edu_high_val_det_btn2.TabIndex = 6
-        Me.maineme_chi_edu_high_val_det_btn2.Text = "詳細"
-        Me.maineme_chi_edu_high_val_det_btn2.UseVisualStyleBackColor = True
-        '
-        'maineme_chi_edu_high_val_label2
-        '
-        Me.maineme_chi_edu_high_val_label2.AutoSize = True
-        Me.maineme_chi_edu_high_val_label2.Location = New System.Drawing.Point(400, 3)
-        Me.maineme_chi_edu_high_val_label2.Name = "maineme_chi_edu_high_val_label2"
-        Me.maineme_chi_edu_high_val_label2.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_high_val_label2.TabIndex = 7
-        Me.maineme_chi_edu_high_val_label2.Text = "高校"
-        '
-        'maineme_chi_edu_mid_val_det_btn2
-        '
-        Me.maineme_chi_edu_mid_val_det_btn2.Location = New System.Drawing.Point(350, 18)
-        Me.maineme_chi_edu_mid_val_det_btn2.Name = "maineme_chi_edu_mid_val_det_btn2"
-        Me.maineme_chi_edu_mid_val_det_btn2.Size = New System.Drawing.Size(40, 21)
-        Me.maineme_chi_edu_mid_val_det_btn2.TabIndex = 8
-        Me.maineme_chi_edu_mid_val_det_btn2.Text = "詳細"
-        Me.maineme_chi_edu_mid_val_det_btn2.UseVisualStyleBackColor = True
-        '
-        'maineme_chi_edu_mid_val_label2
-        '
-        Me.maineme_chi_edu_mid_val_label2.AutoSize = True
-        Me.maineme_chi_edu_mid_val_label2.Location = New System.Drawing.Point(290, 3)
-        Me.maineme_chi_edu_mid_val_label2.Name = "maineme_chi_edu_mid_val_label2"
-        Me.maineme_chi_edu_mid_val_label2.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_mid_val_label2.TabIndex = 9
-        Me.maineme_chi_edu_mid_val_label2.Text = "中学校"
-        '
-        'maineme_chi_edu_ele_val_det_btn2
-        '
-        Me.maineme_chi_edu_ele_val_det_btn2.Location = New System.Drawing.Point(240, 18)
-        Me.maineme_chi_edu_ele_val_det_btn2.Name = "maineme_chi_edu_ele_val_det_btn2"
-        Me.maineme_chi_edu_ele_val_det_btn2.Size = New System.Drawing.Size(40, 21)
-        Me.maineme_chi_edu_ele_val_det_btn2.TabIndex = 10
-        Me.maineme_chi_edu_ele_val_det_btn2.Text = "詳細"
-        Me.maineme_chi_edu_ele_val_det_btn2.UseVisualStyleBackColor = True
-        '
-        'maineme_chi_edu_ele_val_label2
-        '
-        Me.maineme_chi_edu_ele_val_label2.AutoSize = True
-        Me.maineme_chi_edu_ele_val_label2.Location = New System.Drawing.Point(180, 3)
-        Me.maineme_chi_edu_ele_val_label2.Name = "maineme_chi_edu_ele_val_label2"
-        Me.maineme_chi_edu_ele_val_label2.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_ele_val_label2.TabIndex = 11
-        Me.maineme_chi_edu_ele_val_label2.Text = "小学校"
-        '
-        'maineme_chi_edu_kind_val_det_btn2
-        '
-        Me.maineme_chi_edu_kind_val_det_btn2.Location = New System.Drawing.Point(130, 18)
-        Me.maineme_chi_edu_kind_val_det_btn2.Name = "maineme_chi_edu_kind_val_det_btn2"
-        Me.maineme_chi_edu_kind_val_det_btn2.Size = New System.Drawing.Size(40, 21)
-        Me.maineme_chi_edu_kind_val_det_btn2.TabIndex = 12
-        Me.maineme_chi_edu_kind_val_det_btn2.Text = "詳細"
-        Me.maineme_chi_edu_kind_val_det_btn2.UseVisualStyleBackColor = True
-        '
-        'maineme_chi_edu_kind_val_label2
-        '
-        Me.maineme_chi_edu_kind_val_label2.AutoSize = True
-        Me.maineme_chi_edu_kind_val_label2.Location = New System.Drawing.Point(70, 3)
-        Me.maineme_chi_edu_kind_val_label2.Name = "maineme_chi_edu_kind_val_label2"
-        Me.maineme_chi_edu_kind_val_label2.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_kind_val_label2.TabIndex = 13
-        Me.maineme_chi_edu_kind_val_label2.Text = "幼稚園"
-        '
-        'maineme_chi_edu_school_val_label2
-        '
-        Me.maineme_chi_edu_school_val_label2.AutoSize = True
-        Me.maineme_chi_edu_school_val_label2.Location = New System.Drawing.Point(5, 24)
-        Me.maineme_chi_edu_school_val_label2.Name = "maineme_chi_edu_school_val_label2"
-        Me.maineme_chi_edu_school_val_label2.Size = New System.Drawing.Size(60, 12)
-        Me.maineme_chi_edu_school_val_label2.TabIndex = 14
-        Me.maineme_chi_edu_school_val_label2.Text = "教育費"
-        '
-        'maineme_chi_edu_mid_school_val2
-        '
-        Me.maineme_chi_edu_mid_school_val2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_2BindingSource, "mid_school_val", True))
-        Me.maineme_chi_edu_mid_school_val2.Location = New System.Drawing.Point(290, 19)
-        Me.maineme_chi_edu_mid_school_val2.Name = "maineme_chi_edu_mid_school_val2"
-        Me.maineme_chi_edu_mid_school_val2.Size = New System.Drawing.Size(58, 19)
-        Me.maineme_chi_edu_mid_school_val2.TabIndex = 15
-        '
-        'maineme_chi_edu_high_school_val2
-        '
-        Me.maineme_chi_edu_high_school_val2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_2BindingSource, "high_school_val", True))
-        Me.maineme_chi_edu_high_school_val2.Location = New System.Drawing.Point(400, 19)
-        Me.maineme_chi_edu_high_school_val2.Name = "maineme_chi_edu_high_school_val2"
-        Me.maineme_chi_edu_high_school_val2.Size = New System.Drawing.Size(58, 19)
-        Me.maineme_chi_edu_high_school_val2.TabIndex = 16
-        '
-        'maineme_chi_edu_college_school_val2
-        '
-        Me.maineme_chi_edu_college_school_val2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_2BindingSource, "univ_school_val", True))
-        Me.maineme_chi_edu_college_school_val2.Location = New System.Drawing.Point(510, 19)
-        Me.maineme_chi_edu_college_school_val2.Name = "maineme_chi_edu_college_school_val2"
-        Me.maineme_chi_edu_college_school_val2.Size = New System.Drawing.Size(58, 19)
-        Me.maineme_chi_edu_college_school_val2.TabIndex = 17
-        '
-        'maineme_chi_edu_school_test_val_btn2
-        '
-        Me.maineme_chi_edu_school_test_val_btn2.Location = New System.Drawing.Point(620, 17)
-        Me.maineme_chi_edu_school_test_val_btn2.Name = "maineme_chi_edu_school_test_val_btn2"
-        Me.maineme_chi_edu_school_test_val_btn2.Size = New System.Drawing.Size(100, 23)
-        Me.maineme_chi_edu_school_test_val_btn2.TabIndex = 18
-        Me.maineme_chi_edu_school_test_val_btn2.Text = "教育費参考資料"
-        Me.maineme_chi_edu_school_test_val_btn2.UseVisualStyleBackColor = True
-        '
-        'maineme_chi_edu_school_type_panel2
-        '
-        Me.maineme_chi_edu_school_type_panel2.Controls.Add(Me.maineme_chi_edu_area_mno2)
-        Me.maineme_chi_edu_school_type_panel2.Controls.Add(Me.maineme_chi_edu_area_label2)
-        Me.maineme_chi_edu_school_type_panel2.Controls.Add(Me.maineme_chi_edu_study_mno2)
-        Me.maineme_chi_edu_school_type_panel2.Controls.Add(Me.maineme_chi_edu_colleges_label2)
-        Me.maineme_chi_edu_school_type_panel2.Controls.Add(Me.maineme_chi_edu_college_mno2)
-        Me.maineme_chi_edu_school_type_panel2.Controls.Add(Me.maineme_chi_edu_high_school_mno2)
-        Me.maineme_chi_edu_school_type_panel2.Controls.Add(Me.maineme_chi_edu_mid_school_mno2)
-        Me.maineme_chi_edu_school_type_panel2.Controls.Add(Me.maineme_chi_edu_ele_school_mno2)
-        Me.maineme_chi_edu_school_type_panel2.Controls.Add(Me.maineme_chi_edu_kind_school_mno2)
-        Me.maineme_chi_edu_school_type_panel2.Controls.Add(Me.maineme_chi_edu_school_type_label2)
-        Me.maineme_chi_edu_school_type_panel2.Controls.Add(Me.maineme_chi_edu_college_label2)
-        Me.maineme_chi_edu_school_type_panel2.Controls.Add(Me.maineme_chi_edu_high_school_label2)
-        Me.maineme_chi_edu_school_type_panel2.Controls.Add(Me.maineme_chi_edu_mid_school_label2)
-        Me.maineme_chi_edu_school_type_panel2.Controls.Add(Me.maineme_chi_edu_ele_school_label2)
-        Me.maineme_chi_edu_school_type_panel2.Controls.Add(Me.maineme_chi_edu_kind_school_label2)
-        Me.maineme_chi_edu_school_type_panel2.Location = New System.Drawing.Point(3, 26)
-        Me.maineme_chi_edu_school_type_panel2.Name = "maineme_chi_edu_school_type_panel2"
-        Me.maineme_chi_edu_school_type_panel2.Size = New System.Drawing.Size(947, 46)
-        Me.maineme_chi_edu_school_type_panel2.TabIndex = 10
-        '
-        'maineme_chi_edu_area_mno2
-        '
-        Me.maineme_chi_edu_area_mno2.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_2BindingSource, "area_mno", True))
-        Me.maineme_chi_edu_area_mno2.DataSource = Me.Areamst11BindingSource
-        Me.maineme_chi_edu_area_mno2.DisplayMember = "area_name"
-        Me.maineme_chi_edu_area_mno2.FormattingEnabled = True
-        Me.maineme_chi_edu_area_mno2.Location = New System.Drawing.Point(730, 19)
-        Me.maineme_chi_edu_area_mno2.Name = "maineme_chi_edu_area_mno2"
-        Me.maineme_chi_edu_area_mno2.Size = New System.Drawing.Size(100, 20)
-        Me.maineme_chi_edu_area_mno2.TabIndex = 0
-        Me.maineme_chi_edu_area_mno2.ValueMember = "area_name"
-        '
-        'maineme_chi_edu_area_label2
-        '
-        Me.maineme_chi_edu_area_label2.AutoSize = True
-        Me.maineme_chi_edu_area_label2.Location = New System.Drawing.Point(730, 3)
-        Me.maineme_chi_edu_area_label2.Name = "maineme_chi_edu_area_label2"
-        Me.maineme_chi_edu_area_label2.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_area_label2.TabIndex = 1
-        Me.maineme_chi_edu_area_label2.Text = "住まい"
-        '
-        'maineme_chi_edu_study_mno2
-        '
-        Me.maineme_chi_edu_study_mno2.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_2BindingSource, "study_mno", True))
-        Me.maineme_chi_edu_study_mno2.DataSource = Me.Studymst11BindingSource
-        Me.maineme_chi_edu_study_mno2.DisplayMember = "study_name"
-        Me.maineme_chi_edu_study_mno2.FormattingEnabled = True
-        Me.maineme_chi_edu_study_mno2.Location = New System.Drawing.Point(620, 19)
-        Me.maineme_chi_edu_study_mno2.Name = "maineme_chi_edu_study_mno2"
-        Me.maineme_chi_edu_study_mno2.Size = New System.Drawing.Size(100, 20)
-        Me.maineme_chi_edu_study_mno2.TabIndex = 2
-        Me.maineme_chi_edu_study_mno2.ValueMember = "study_name"
-        '
-        'maineme_chi_edu_colleges_label2
-        '
-        Me.maineme_chi_edu_colleges_label2.AutoSize = True
-        Me.maineme_chi_edu_colleges_label2.Location = New System.Drawing.Point(620, 3)
-        Me.maineme_chi_edu_colleges_label2.Name = "maineme_chi_edu_colleges_label2"
-        Me.maineme_chi_edu_colleges_label2.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_colleges_label2.TabIndex = 3
-        Me.maineme_chi_edu_colleges_label2.Text = "学部"
-        '
-        'maineme_chi_edu_college_mno2
-        '
-        Me.maineme_chi_edu_college_mno2.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_2BindingSource, "collenge_mno", True))
-        Me.maineme_chi_edu_college_mno2.DataSource = Me.Collengemst11BindingSource
-        Me.maineme_chi_edu_college_mno2.DisplayMember = "collenge_name"
-        Me.maineme_chi_edu_college_mno2.FormattingEnabled = True
-        Me.maineme_chi_edu_college_mno2.Location = New System.Drawing.Point(510, 19)
-        Me.maineme_chi_edu_college_mno2.Name = "maineme_chi_edu_college_mno2"
-        Me.maineme_chi_edu_college_mno2.Size = New System.Drawing.Size(100, 20)
-        Me.maineme_chi_edu_college_mno2.TabIndex = 4
-        Me.maineme_chi_edu_college_mno2.ValueMember = "collenge_name"
-        '
-        'maineme_chi_edu_high_school_mno2
-        '
-        Me.maineme_chi_edu_high_school_mno2.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_2BindingSource, "high_school_mno", True))
-        Me.maineme_chi_edu_high_school_mno2.DataSource = Me.Schoolmstme1BindingSource
-        Me.maineme_chi_edu_high_school_mno2.DisplayMember = "school_name"
-        Me.maineme_chi_edu_high_school_mno2.FormattingEnabled = True
-        Me.maineme_chi_edu_high_school_mno2.Location = New System.Drawing.Point(400, 19)
-        Me.maineme_chi_edu_high_school_mno2.Name = "maineme_chi_edu_high_school_mno2"
-        Me.maineme_chi_edu_high_school_mno2.Size = New System.Drawing.Size(100, 20)
-        Me.maineme_chi_edu_high_school_mno2.TabIndex = 5
-        Me.maineme_chi_edu_high_school_mno2.ValueMember = "school_name"
-        '
-        'maineme_chi_edu_mid_school_mno2
-        '
-        Me.maineme_chi_edu_mid_school_mno2.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_2BindingSource, "mid_school_mno", True))
-        Me.maineme_chi_edu_mid_school_mno2.DataSource = Me.Schoolmstme11BindingSource
-        Me.maineme_chi_edu_mid_school_mno2.DisplayMember = "school_name"
-        Me.maineme_chi_edu_mid_school_mno2.FormattingEnabled = True
-        Me.maineme_chi_edu_mid_school_mno2.Location = New System.Drawing.Point(290, 19)
-        Me.maineme_chi_edu_mid_school_mno2.Name = "maineme_chi_edu_mid_school_mno2"
-        Me.maineme_chi_edu_mid_school_mno2.Size = New System.Drawing.Size(100, 20)
-        Me.maineme_chi_edu_mid_school_mno2.TabIndex = 6
-        Me.maineme_chi_edu_mid_school_mno2.ValueMember = "school_name"
-        '
-        'maineme_chi_edu_ele_school_mno2
-        '
-        Me.maineme_chi_edu_ele_school_mno2.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_2BindingSource, "ele_school_mno", True))
-        Me.maineme_chi_edu_ele_school_mno2.DataSource = Me.Schoolmstme12BindingSource
-        Me.maineme_chi_edu_ele_school_mno2.DisplayMember = "school_name"
-        Me.maineme_chi_edu_ele_school_mno2.FormattingEnabled = True
-        Me.maineme_chi_edu_ele_school_mno2.Location = New System.Drawing.Point(180, 19)
-        Me.maineme_chi_edu_ele_school_mno2.Name = "maineme_chi_edu_ele_school_mno2"
-        Me.maineme_chi_edu_ele_school_mno2.Size = New System.Drawing.Size(100, 20)
-        Me.maineme_chi_edu_ele_school_mno2.TabIndex = 7
-        Me.maineme_chi_edu_ele_school_mno2.ValueMember = "school_name"
-        '
-        'maineme_chi_edu_kind_school_mno2
-        '
-        Me.maineme_chi_edu_kind_school_mno2.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_2BindingSource, "kind_school_mno", True))
-        Me.maineme_chi_edu_kind_school_mno2.DataSource = Me.Schoolmstme13BindingSource
-        Me.maineme_chi_edu_kind_school_mno2.DisplayMember = "school_name"
-        Me.maineme_chi_edu_kind_school_mno2.FormattingEnabled = True
-        Me.maineme_chi_edu_kind_school_mno2.Location = New System.Drawing.Point(70, 19)
-        Me.maineme_chi_edu_kind_school_mno2.Name = "maineme_chi_edu_kind_school_mno2"
-        Me.maineme_chi_edu_kind_school_mno2.Size = New System.Drawing.Size(100, 20)
-        Me.maineme_chi_edu_kind_school_mno2.TabIndex = 8
-        Me.maineme_chi_edu_kind_school_mno2.ValueMember = "school_name"
-        '
-        'maineme_chi_edu_school_type_label2
-        '
-        Me.maineme_chi_edu_school_type_label2.AutoSize = True
-        Me.maineme_chi_edu_school_type_label2.Location = New System.Drawing.Point(5, 24)
-        Me.maineme_chi_edu_school_type_label2.Name = "maineme_chi_edu_school_type_label2"
-        Me.maineme_chi_edu_school_type_label2.Size = New System.Drawing.Size(60, 12)
-        Me.maineme_chi_edu_school_type_label2.TabIndex = 9
-        Me.maineme_chi_edu_school_type_label2.Text = "学校種別"
-        '
-        'maineme_chi_edu_college_label2
-        '
-        Me.maineme_chi_edu_college_label2.AutoSize = True
-        Me.maineme_chi_edu_college_label2.Location = New System.Drawing.Point(510, 3)
-        Me.maineme_chi_edu_college_label2.Name = "maineme_chi_edu_college_label2"
-        Me.maineme_chi_edu_college_label2.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_college_label2.TabIndex = 10
-        Me.maineme_chi_edu_college_label2.Text = "大学"
-        '
-        'maineme_chi_edu_high_school_label2
-        '
-        Me.maineme_chi_edu_high_school_label2.AutoSize = True
-        Me.maineme_chi_edu_high_school_label2.Location = New System.Drawing.Point(400, 3)
-        Me.maineme_chi_edu_high_school_label2.Name = "maineme_chi_edu_high_school_label2"
-        Me.maineme_chi_edu_high_school_label2.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_high_school_label2.TabIndex = 11
-        Me.maineme_chi_edu_high_school_label2.Text = "高校"
-        '
-        'maineme_chi_edu_mid_school_label2
-        '
-        Me.maineme_chi_edu_mid_school_label2.AutoSize = True
-        Me.maineme_chi_edu_mid_school_label2.Location = New System.Drawing.Point(290, 3)
-        Me.maineme_chi_edu_mid_school_label2.Name = "maineme_chi_edu_mid_school_label2"
-        Me.maineme_chi_edu_mid_school_label2.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_mid_school_label2.TabIndex = 12
-        Me.maineme_chi_edu_mid_school_label2.Text = "中学校"
-        '
-        'maineme_chi_edu_ele_school_label2
-        '
-        Me.maineme_chi_edu_ele_school_label2.AutoSize = True
-        Me.maineme_chi_edu_ele_school_label2.Location = New System.Drawing.Point(180, 3)
-        Me.maineme_chi_edu_ele_school_label2.Name = "maineme_chi_edu_ele_school_label2"
-        Me.maineme_chi_edu_ele_school_label2.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_ele_school_label2.TabIndex = 13
-        Me.maineme_chi_edu_ele_school_label2.Text = "小学校"
-        '
-        'maineme_chi_edu_kind_school_label2
-        '
-        Me.maineme_chi_edu_kind_school_label2.AutoSize = True
-        Me.maineme_chi_edu_kind_school_label2.Location = New System.Drawing.Point(70, 3)
-        Me.maineme_chi_edu_kind_school_label2.Name = "maineme_chi_edu_kind_school_label2"
-        Me.maineme_chi_edu_kind_school_label2.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_kind_school_label2.TabIndex = 14
-        Me.maineme_chi_edu_kind_school_label2.Text = "幼稚園"
-        '
-        'maineme_chi_edu_all_val_panel2
-        '
-        Me.maineme_chi_edu_all_val_panel2.Controls.Add(Me.maineme_chi_edu_all_upval_label2)
-        Me.maineme_chi_edu_all_val_panel2.Controls.Add(Me.maineme_chi_edu_all_vals_label2)
-        Me.maineme_chi_edu_all_val_panel2.Location = New System.Drawing.Point(851, 74)
-        Me.maineme_chi_edu_all_val_panel2.Name = "maineme_chi_edu_all_val_panel2"
-        Me.maineme_chi_edu_all_val_panel2.Size = New System.Drawing.Size(97, 46)
-        Me.maineme_chi_edu_all_val_panel2.TabIndex = 11
-        '
-        'maineme_chi_edu_all_upval_label2
-        '
-        Me.maineme_chi_edu_all_upval_label2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_2BindingSource, "upall_val", True))
-        Me.maineme_chi_edu_all_upval_label2.Location = New System.Drawing.Point(3, 30)
-        Me.maineme_chi_edu_all_upval_label2.Name = "maineme_chi_edu_all_upval_label2"
-        Me.maineme_chi_edu_all_upval_label2.Size = New System.Drawing.Size(80, 12)
-        Me.maineme_chi_edu_all_upval_label2.TabIndex = 0
-        '
-        'maineme_chi_edu_all_vals_label2
-        '
-        Me.maineme_chi_edu_all_vals_label2.AutoSize = True
-        Me.maineme_chi_edu_all_vals_label2.Location = New System.Drawing.Point(3, 3)
-        Me.maineme_chi_edu_all_vals_label2.Name = "maineme_chi_edu_all_vals_label2"
-        Me.maineme_chi_edu_all_vals_label2.Size = New System.Drawing.Size(60, 12)
-        Me.maineme_chi_edu_all_vals_label2.TabIndex = 1
-        Me.maineme_chi_edu_all_vals_label2.Text = "合計金額"
-        '
-        'maineme_chi_edu1
-        '
-        Me.maineme_chi_edu1.Controls.Add(Me.maineme_chi_edu_grade_label1)
-        Me.maineme_chi_edu1.Controls.Add(Me.maineme_chi_edu_year_label1)
-        Me.maineme_chi_edu1.Controls.Add(Me.maineme_chi_edu_year_text1)
-        Me.maineme_chi_edu1.Controls.Add(Me.maineme_chi_edu_status_label1)
-        Me.maineme_chi_edu1.Controls.Add(Me.maineme_chi_edu_status_combo1)
-        Me.maineme_chi_edu1.Controls.Add(Me.maineme_chi_edu_fs_age_label1)
-        Me.maineme_chi_edu1.Controls.Add(Me.maineme_chi_edu_age_label1)
-        Me.maineme_chi_edu1.Controls.Add(Me.maineme_chi_edu_fsno_label1)
-        Me.maineme_chi_edu1.Controls.Add(Me.maineme_chi_edu_fsno_text1)
-        Me.maineme_chi_edu1.Controls.Add(Me.maineme_chi_edu_school_val_panel1)
-        Me.maineme_chi_edu1.Controls.Add(Me.maineme_chi_edu_school_type_panel1)
-        Me.maineme_chi_edu1.Controls.Add(Me.maineme_chi_edu_all_val_panel1)
-        Me.maineme_chi_edu1.Location = New System.Drawing.Point(6, 934)
-        Me.maineme_chi_edu1.Name = "maineme_chi_edu1"
-        Me.maineme_chi_edu1.Size = New System.Drawing.Size(957, 124)
-        Me.maineme_chi_edu1.TabIndex = 9
-        '
-        'maineme_chi_edu_grade_label1
-        '
-        Me.maineme_chi_edu_grade_label1.AutoSize = True
-        Me.maineme_chi_edu_grade_label1.Location = New System.Drawing.Point(413, 8)
-        Me.maineme_chi_edu_grade_label1.Name = "maineme_chi_edu_grade_label1"
-        Me.maineme_chi_edu_grade_label1.Size = New System.Drawing.Size(30, 12)
-        Me.maineme_chi_edu_grade_label1.TabIndex = 0
-        Me.maineme_chi_edu_grade_label1.Text = "年生"
-        '
-        'maineme_chi_edu_year_label1
-        '
-        Me.maineme_chi_edu_year_label1.AutoSize = True
-        Me.maineme_chi_edu_year_label1.Location = New System.Drawing.Point(351, 8)
-        Me.maineme_chi_edu_year_label1.Name = "maineme_chi_edu_year_label1"
-        Me.maineme_chi_edu_year_label1.Size = New System.Drawing.Size(30, 12)
-        Me.maineme_chi_edu_year_label1.TabIndex = 1
-        Me.maineme_chi_edu_year_label1.Text = "学年"
-        '
-        'maineme_chi_edu_year_text1
-        '
-        Me.maineme_chi_edu_year_text1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_1BindingSource, "sch_status_grade", True))
-        Me.maineme_chi_edu_year_text1.Location = New System.Drawing.Point(387, 8)
-        Me.maineme_chi_edu_year_text1.Name = "maineme_chi_edu_year_text1"
-        Me.maineme_chi_edu_year_text1.Size = New System.Drawing.Size(20, 12)
-        Me.maineme_chi_edu_year_text1.TabIndex = 2
-        '
-        'maineme_chi_edu_status_label1
-        '
-        Me.maineme_chi_edu_status_label1.AutoSize = True
-        Me.maineme_chi_edu_status_label1.Location = New System.Drawing.Point(229, 8)
-        Me.maineme_chi_edu_status_label1.Name = "maineme_chi_edu_status_label1"
-        Me.maineme_chi_edu_status_label1.Size = New System.Drawing.Size(50, 12)
-        Me.maineme_chi_edu_status_label1.TabIndex = 3
-        Me.maineme_chi_edu_status_label1.Text = "就学状況"
-        '
-        'maineme_chi_edu_status_combo1
-        '
-        Me.maineme_chi_edu_status_combo1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_1BindingSource, "sch_status_mno", True))
-        Me.maineme_chi_edu_status_combo1.Location = New System.Drawing.Point(285, 8)
-        Me.maineme_chi_edu_status_combo1.Name = "maineme_chi_edu_status_combo1"
-        Me.maineme_chi_edu_status_combo1.Size = New System.Drawing.Size(60, 12)
-        Me.maineme_chi_edu_status_combo1.TabIndex = 4
-        '
-        'maineme_chi_edu_fs_age_label1
-        '
-        Me.maineme_chi_edu_fs_age_label1.AutoSize = True
-        Me.maineme_chi_edu_fs_age_label1.Location = New System.Drawing.Point(183, 8)
-        Me.maineme_chi_edu_fs_age_label1.Name = "maineme_chi_edu_fs_age_label1"
-        Me.maineme_chi_edu_fs_age_label1.Size = New System.Drawing.Size(40, 12)
-        Me.maineme_chi_edu_fs_age_label1.TabIndex = 5
-        '
-        'maineme_chi_edu_age_label1
-        '
-        Me.maineme_chi_edu_age_label1.AutoSize = True
-        Me.maineme_chi_edu_age_label1.Location = New System.Drawing.Point(147, 8)
-        Me.maineme_chi_edu_age_label1.Name = "maineme_chi_edu_age_label1"
-        Me.maineme_chi_edu_age_label1.Size = New System.Drawing.Size(30, 12)
-        Me.maineme_chi_edu_age_label1.TabIndex = 6
-        Me.maineme_chi_edu_age_label1.Text = "年齢"
-        '
-        'maineme_chi_edu_fsno_label1
-        '
-        Me.maineme_chi_edu_fsno_label1.AutoSize = True
-        Me.maineme_chi_edu_fsno_label1.Location = New System.Drawing.Point(5, 8)
-        Me.maineme_chi_edu_fsno_label1.Name = "maineme_chi_edu_fsno_label1"
-        Me.maineme_chi_edu_fsno_label1.Size = New System.Drawing.Size(40, 12)
-        Me.maineme_chi_edu_fsno_label1.TabIndex = 7
-        Me.maineme_chi_edu_fsno_label1.Text = "お子様"
-        '
-        'maineme_chi_edu_fsno_text1
-        '
-        Me.maineme_chi_edu_fsno_text1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_1BindingSource, "child_edu_fs_no", True))
-        Me.maineme_chi_edu_fsno_text1.Location = New System.Drawing.Point(51, 8)
-        Me.maineme_chi_edu_fsno_text1.Name = "maineme_chi_edu_fsno_text1"
-        Me.maineme_chi_edu_fsno_text1.Size = New System.Drawing.Size(90, 12)
-        Me.maineme_chi_edu_fsno_text1.TabIndex = 8
-        '
-        'maineme_chi_edu_school_val_panel1
-        '
-        Me.maineme_chi_edu_school_val_panel1.Controls.Add(Me.maineme_chi_edu_all_val_label1)
-        Me.maineme_chi_edu_school_val_panel1.Controls.Add(Me.maineme_chi_edu_mid_school_val1)
-        Me.maineme_chi_edu_school_val_panel1.Controls.Add(Me.maineme_chi_edu_ele_school_val1)
-        Me.maineme_chi_edu_school_val_panel1.Controls.Add(Me.maineme_chi_edu_high_school_val1)
-        Me.maineme_chi_edu_school_val_panel1.Controls.Add(Me.maineme_chi_edu_college_school_val1)
-        Me.maineme_chi_edu_school_val_panel1.Controls.Add(Me.maineme_chi_edu_kind_school_val1)
-        Me.maineme_chi_edu_school_val_panel1.Controls.Add(Me.maineme_chi_edu_colleges_val_label1)
-        Me.maineme_chi_edu_school_val_panel1.Controls.Add(Me.maineme_chi_edu_college_val_det_btn1)
-        Me.maineme_chi_edu_school_val_panel1.Controls.Add(Me.maineme_chi_edu_college_val_label1)
-        Me.maineme_chi_edu_school_val_panel1.Controls.Add(Me.maineme_chi_edu_high_val_det_btn1)
-        Me.maineme_chi_edu_school_val_panel1.Controls.Add(Me.maineme_chi_edu_high_val_label1)
-        Me.maineme_chi_edu_school_val_panel1.Controls.Add(Me.maineme_chi_edu_mid_val_det_btn1)
-        Me.maineme_chi_edu_school_val_panel1.Controls.Add(Me.maineme_chi_edu_mid_val_label1)
-        Me.maineme_chi_edu_school_val_panel1.Controls.Add(Me.maineme_chi_edu_ele_val_det_btn1)
-        Me.maineme_chi_edu_school_val_panel1.Controls.Add(Me.maineme_chi_edu_ele_val_label1)
-        Me.maineme_chi_edu_school_val_panel1.Controls.Add(Me.maineme_chi_edu_kind_val_det_btn1)
-        Me.maineme_chi_edu_school_val_panel1.Controls.Add(Me.maineme_chi_edu_kind_val_label1)
-        Me.maineme_chi_edu_school_val_panel1.Controls.Add(Me.maineme_chi_edu_school_val_label1)
-        Me.maineme_chi_edu_school_val_panel1.Controls.Add(Me.maineme_chi_edu_school_test_val_btn1)
-        Me.maineme_chi_edu_school_val_panel1.Location = New System.Drawing.Point(3, 74)
-        Me.maineme_chi_edu_school_val_panel1.Name = "maineme_chi_edu_school_val_panel1"
-        Me.maineme_chi_edu_school_val_panel1.Size = New System.Drawing.Size(845, 46)
-        Me.maineme_chi_edu_school_val_panel1.TabIndex = 9
-        '
-        'maineme_chi_edu_all_val_label1
-        '
-        Me.maineme_chi_edu_all_val_label1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_1BindingSource, "all_val", True))
-        Me.maineme_chi_edu_all_val_label1.Location = New System.Drawing.Point(3, 17)
-        Me.maineme_chi_edu_all_val_label1.Name = "maineme_chi_edu_all_val_label1"
-        Me.maineme_chi_edu_all_val_label1.Size = New System.Drawing.Size(80, 12)
-        Me.maineme_chi_edu_all_val_label1.TabIndex = 0
-        '
-        'maineme_chi_edu_mid_school_val1
-        '
-        Me.maineme_chi_edu_mid_school_val1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_1BindingSource, "mid_school_val", True))
-        Me.maineme_chi_edu_mid_school_val1.Location = New System.Drawing.Point(290, 19)
-        Me.maineme_chi_edu_mid_school_val1.Name = "maineme_chi_edu_mid_school_val1"
-        Me.maineme_chi_edu_mid_school_val1.Size = New System.Drawing.Size(58, 19)
-        Me.maineme_chi_edu_mid_school_val1.TabIndex = 1
-        '
-        'maineme_chi_edu_ele_school_val1
-        '
-        Me.maineme_chi_edu_ele_school_val1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_1BindingSource, "ele_school_val", True))
-        Me.maineme_chi_edu_ele_school_val1.Location = New System.Drawing.Point(180, 19)
-        Me.maineme_chi_edu_ele_school_val1.Name = "maineme_chi_edu_ele_school_val1"
-        Me.maineme_chi_edu_ele_school_val1.Size = New System.Drawing.Size(58, 19)
-        Me.maineme_chi_edu_ele_school_val1.TabIndex = 2
-        '
-        'maineme_chi_edu_high_school_val1
-        '
-        Me.maineme_chi_edu_high_school_val1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_1BindingSource, "high_school_val", True))
-        Me.maineme_chi_edu_high_school_val1.Location = New System.Drawing.Point(400, 19)
-        Me.maineme_chi_edu_high_school_val1.Name = "maineme_chi_edu_high_school_val1"
-        Me.maineme_chi_edu_high_school_val1.Size = New System.Drawing.Size(58, 19)
-        Me.maineme_chi_edu_high_school_val1.TabIndex = 3
-        '
-        'maineme_chi_edu_college_school_val1
-        '
-        Me.maineme_chi_edu_college_school_val1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_1BindingSource, "univ_school_val", True))
-        Me.maineme_chi_edu_college_school_val1.Location = New System.Drawing.Point(510, 19)
-        Me.maineme_chi_edu_college_school_val1.Name = "maineme_chi_edu_college_school_val1"
-        Me.maineme_chi_edu_college_school_val1.Size = New System.Drawing.Size(58, 19)
-        Me.maineme_chi_edu_college_school_val1.TabIndex = 4
-        '
-        'maineme_chi_edu_kind_school_val1
-        '
-        Me.maineme_chi_edu_kind_school_val1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_1BindingSource, "kind_school_val", True))
-        Me.maineme_chi_edu_kind_school_val1.Location = New System.Drawing.Point(70, 19)
-        Me.maineme_chi_edu_kind_school_val1.Name = "maineme_chi_edu_kind_school_val1"
-        Me.maineme_chi_edu_kind_school_val1.Size = New System.Drawing.Size(58, 19)
-        Me.maineme_chi_edu_kind_school_val1.TabIndex = 5
-        '
-        'maineme_chi_edu_colleges_val_label1
-        '
-        Me.maineme_chi_edu_colleges_val_label1.AutoSize = True
-        Me.maineme_chi_edu_colleges_val_label1.Location = New System.Drawing.Point(620, 3)
-        Me.maineme_chi_edu_colleges_val_label1.Name = "maineme_chi_edu_colleges_val_label1"
-        Me.maineme_chi_edu_colleges_val_label1.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_colleges_val_label1.TabIndex = 6
-        Me.maineme_chi_edu_colleges_val_label1.Text = "大学等"
-        '
-        'maineme_chi_edu_college_val_det_btn1
-        '
-        Me.maineme_chi_edu_college_val_det_btn1.Location = New System.Drawing.Point(570, 18)
-        Me.maineme_chi_edu_college_val_det_btn1.Name = "maineme_chi_edu_college_val_det_btn1"
-        Me.maineme_chi_edu_college_val_det_btn1.Size = New System.Drawing.Size(40, 21)
-        Me.maineme_chi_edu_college_val_det_btn1.TabIndex = 7
-        Me.maineme_chi_edu_college_val_det_btn1.Text = "詳細"
-        Me.maineme_chi_edu_college_val_det_btn1.UseVisualStyleBackColor = True
-        '
-        'maineme_chi_edu_college_val_label1
-        '
-        Me.maineme_chi_edu_college_val_label1.AutoSize = True
-        Me.maineme_chi_edu_college_val_label1.Location = New System.Drawing.Point(510, 3)
-        Me.maineme_chi_edu_college_val_label1.Name = "maineme_chi_edu_college_val_label1"
-        Me.maineme_chi_edu_college_val_label1.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_college_val_label1.TabIndex = 8
-        Me.maineme_chi_edu_college_val_label1.Text = "大学"
-        '
-        'maineme_chi_edu_high_val_det_btn1
-        '
-        Me.maineme_chi_edu_high_val_det_btn1.Location = New System.Drawing.Point(460, 18)
-        Me.maineme_chi_edu_high_val_det_btn1.Name = "maineme_chi_edu_high_val_det_btn1"
-        Me.maineme_chi_edu_high_val_det_btn1.Size = New System.Drawing.Size(40, 21)
-        Me.maineme_chi_edu_high_val_det_btn1.TabIndex = 9
-        Me.maineme_chi_edu_high_val_det_btn1.Text = "詳細"
-        Me.maineme_chi_edu_high_val_det_btn1.UseVisualStyleBackColor = True
-        '
-        'maineme_chi_edu_high_val_label1
-        '
-        Me.maineme_chi_edu_high_val_label1.AutoSize = True
-        Me.maineme_chi_edu_high_val_label1.Location = New System.Drawing.Point(400, 3)
-        Me.maineme_chi_edu_high_val_label1.Name = "maineme_chi_edu_high_val_label1"
-        Me.maineme_chi_edu_high_val_label1.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_high_val_label1.TabIndex = 10
-        Me.maineme_chi_edu_high_val_label1.Text = "高校"
-        '
-        'maineme_chi_edu_mid_val_det_btn1
-        '
-        Me.maineme_chi_edu_mid_val_det_btn1.Location = New System.Drawing.Point(350, 18)
-        Me.maineme_chi_edu_mid_val_det_btn1.Name = "maineme_chi_edu_mid_val_det_btn1"
-        Me.maineme_chi_edu_mid_val_det_btn1.Size = New System.Drawing.Size(40, 21)
-        Me.maineme_chi_edu_mid_val_det_btn1.TabIndex = 11
-        Me.maineme_chi_edu_mid_val_det_btn1.Text = "詳細"
-        Me.maineme_chi_edu_mid_val_det_btn1.UseVisualStyleBackColor = True
-        '
-        'maineme_chi_edu_mid_val_label1
-        '
-        Me.maineme_chi_edu_mid_val_label1.AutoSize = True
-        Me.maineme_chi_edu_mid_val_label1.Location = New System.Drawing.Point(290, 3)
-        Me.maineme_chi_edu_mid_val_label1.Name = "maineme_chi_edu_mid_val_label1"
-        Me.maineme_chi_edu_mid_val_label1.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_mid_val_label1.TabIndex = 12
-        Me.maineme_chi_edu_mid_val_label1.Text = "中学校"
-        '
-        'maineme_chi_edu_ele_val_det_btn1
-        '
-        Me.maineme_chi_edu_ele_val_det_btn1.Location = New System.Drawing.Point(240, 18)
-        Me.maineme_chi_edu_ele_val_det_btn1.Name = "maineme_chi_edu_ele_val_det_btn1"
-        Me.maineme_chi_edu_ele_val_det_btn1.Size = New System.Drawing.Size(40, 21)
-        Me.maineme_chi_edu_ele_val_det_btn1.TabIndex = 13
-        Me.maineme_chi_edu_ele_val_det_btn1.Text = "詳細"
-        Me.maineme_chi_edu_ele_val_det_btn1.UseVisualStyleBackColor = True
-        '
-        'maineme_chi_edu_ele_val_label1
-        '
-        Me.maineme_chi_edu_ele_val_label1.AutoSize = True
-        Me.maineme_chi_edu_ele_val_label1.Location = New System.Drawing.Point(180, 3)
-        Me.maineme_chi_edu_ele_val_label1.Name = "maineme_chi_edu_ele_val_label1"
-        Me.maineme_chi_edu_ele_val_label1.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_ele_val_label1.TabIndex = 14
-        Me.maineme_chi_edu_ele_val_label1.Text = "小学校"
-        '
-        'maineme_chi_edu_kind_val_det_btn1
-        '
-        Me.maineme_chi_edu_kind_val_det_btn1.Location = New System.Drawing.Point(130, 18)
-        Me.maineme_chi_edu_kind_val_det_btn1.Name = "maineme_chi_edu_kind_val_det_btn1"
-        Me.maineme_chi_edu_kind_val_det_btn1.Size = New System.Drawing.Size(40, 21)
-        Me.maineme_chi_edu_kind_val_det_btn1.TabIndex = 15
-        Me.maineme_chi_edu_kind_val_det_btn1.Text = "詳細"
-        Me.maineme_chi_edu_kind_val_det_btn1.UseVisualStyleBackColor = True
-        '
-        'maineme_chi_edu_kind_val_label1
-        '
-        Me.maineme_chi_edu_kind_val_label1.AutoSize = True
-        Me.maineme_chi_edu_kind_val_label1.Location = New System.Drawing.Point(70, 3)
-        Me.maineme_chi_edu_kind_val_label1.Name = "maineme_chi_edu_kind_val_label1"
-        Me.maineme_chi_edu_kind_val_label1.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_kind_val_label1.TabIndex = 16
-        Me.maineme_chi_edu_kind_val_label1.Text = "幼稚園"
-        '
-        'maineme_chi_edu_school_val_label1
-        '
-        Me.maineme_chi_edu_school_val_label1.AutoSize = True
-        Me.maineme_chi_edu_school_val_label1.Location = New System.Drawing.Point(5, 24)
-        Me.maineme_chi_edu_school_val_label1.Name = "maineme_chi_edu_school_val_label1"
-        Me.maineme_chi_edu_school_val_label1.Size = New System.Drawing.Size(60, 12)
-        Me.maineme_chi_edu_school_val_label1.TabIndex = 17
-        Me.maineme_chi_edu_school_val_label1.Text = "教育費"
-        '
-        'maineme_chi_edu_school_test_val_btn1
-        '
-        Me.maineme_chi_edu_school_test_val_btn1.Location = New System.Drawing.Point(620, 17)
-        Me.maineme_chi_edu_school_test_val_btn1.Name = "maineme_chi_edu_school_test_val_btn1"
-        Me.maineme_chi_edu_school_test_val_btn1.Size = New System.Drawing.Size(100, 23)
-        Me.maineme_chi_edu_school_test_val_btn1.TabIndex = 18
-        Me.maineme_chi_edu_school_test_val_btn1.Text = "教育費参考資料"
-        Me.maineme_chi_edu_school_test_val_btn1.UseVisualStyleBackColor = True
-        '
-        'maineme_chi_edu_school_type_panel1
-        '
-        Me.maineme_chi_edu_school_type_panel1.Controls.Add(Me.maineme_chi_edu_area_mno1)
-        Me.maineme_chi_edu_school_type_panel1.Controls.Add(Me.maineme_chi_edu_area_label1)
-        Me.maineme_chi_edu_school_type_panel1.Controls.Add(Me.maineme_chi_edu_study_mno1)
-        Me.maineme_chi_edu_school_type_panel1.Controls.Add(Me.maineme_chi_edu_colleges_label1)
-        Me.maineme_chi_edu_school_type_panel1.Controls.Add(Me.maineme_chi_edu_college_mno1)
-        Me.maineme_chi_edu_school_type_panel1.Controls.Add(Me.maineme_chi_edu_high_school_mno1)
-        Me.maineme_chi_edu_school_type_panel1.Controls.Add(Me.maineme_chi_edu_mid_school_mno1)
-        Me.maineme_chi_edu_school_type_panel1.Controls.Add(Me.maineme_chi_edu_ele_school_mno1)
-        Me.maineme_chi_edu_school_type_panel1.Controls.Add(Me.maineme_chi_edu_kind_school_mno1)
-        Me.maineme_chi_edu_school_type_panel1.Controls.Add(Me.maineme_chi_edu_school_type_label1)
-        Me.maineme_chi_edu_school_type_panel1.Controls.Add(Me.maineme_chi_edu_college_label1)
-        Me.maineme_chi_edu_school_type_panel1.Controls.Add(Me.maineme_chi_edu_high_school_label1)
-        Me.maineme_chi_edu_school_type_panel1.Controls.Add(Me.maineme_chi_edu_mid_school_label1)
-        Me.maineme_chi_edu_school_type_panel1.Controls.Add(Me.maineme_chi_edu_ele_school_label1)
-        Me.maineme_chi_edu_school_type_panel1.Controls.Add(Me.maineme_chi_edu_kind_school_label1)
-        Me.maineme_chi_edu_school_type_panel1.Location = New System.Drawing.Point(3, 26)
-        Me.maineme_chi_edu_school_type_panel1.Name = "maineme_chi_edu_school_type_panel1"
-        Me.maineme_chi_edu_school_type_panel1.Size = New System.Drawing.Size(947, 46)
-        Me.maineme_chi_edu_school_type_panel1.TabIndex = 10
-        '
-        'maineme_chi_edu_area_mno1
-        '
-        Me.maineme_chi_edu_area_mno1.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_1BindingSource, "area_mno", True))
-        Me.maineme_chi_edu_area_mno1.DataSource = Me.Areamst1BindingSource1
-        Me.maineme_chi_edu_area_mno1.DisplayMember = "area_name"
-        Me.maineme_chi_edu_area_mno1.FormattingEnabled = True
-        Me.maineme_chi_edu_area_mno1.Location = New System.Drawing.Point(730, 19)
-        Me.maineme_chi_edu_area_mno1.Name = "maineme_chi_edu_area_mno1"
-        Me.maineme_chi_edu_area_mno1.Size = New System.Drawing.Size(100, 20)
-        Me.maineme_chi_edu_area_mno1.TabIndex = 0
-        Me.maineme_chi_edu_area_mno1.ValueMember = "area_name"
-        '
-        'maineme_chi_edu_area_label1
-        '
-        Me.maineme_chi_edu_area_label1.AutoSize = True
-        Me.maineme_chi_edu_area_label1.Location = New System.Drawing.Point(730, 3)
-        Me.maineme_chi_edu_area_label1.Name = "maineme_chi_edu_area_label1"
-        Me.maineme_chi_edu_area_label1.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_area_label1.TabIndex = 1
-        Me.maineme_chi_edu_area_label1.Text = "住まい"
-        '
-        'maineme_chi_edu_study_mno1
-        '
-        Me.maineme_chi_edu_study_mno1.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_1BindingSource, "study_mno", True))
-        Me.maineme_chi_edu_study_mno1.DataSource = Me.Studymst1BindingSource1
-        Me.maineme_chi_edu_study_mno1.DisplayMember = "study_name"
-        Me.maineme_chi_edu_study_mno1.FormattingEnabled = True
-        Me.maineme_chi_edu_study_mno1.Location = New System.Drawing.Point(620, 19)
-        Me.maineme_chi_edu_study_mno1.Name = "maineme_chi_edu_study_mno1"
-        Me.maineme_chi_edu_study_mno1.Size = New System.Drawing.Size(100, 20)
-        Me.maineme_chi_edu_study_mno1.TabIndex = 2
-        Me.maineme_chi_edu_study_mno1.ValueMember = "study_name"
-        '
-        'maineme_chi_edu_colleges_label1
-        '
-        Me.maineme_chi_edu_colleges_label1.AutoSize = True
-        Me.maineme_chi_edu_colleges_label1.Location = New System.Drawing.Point(620, 3)
-        Me.maineme_chi_edu_colleges_label1.Name = "maineme_chi_edu_colleges_label1"
-        Me.maineme_chi_edu_colleges_label1.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_colleges_label1.TabIndex = 3
-        Me.maineme_chi_edu_colleges_label1.Text = "学部"
-        '
-        'maineme_chi_edu_college_mno1
-        '
-        Me.maineme_chi_edu_college_mno1.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_1BindingSource, "collenge_mno", True))
-        Me.maineme_chi_edu_college_mno1.DataSource = Me.Collengemst1BindingSource1
-        Me.maineme_chi_edu_college_mno1.DisplayMember = "collenge_name"
-        Me.maineme_chi_edu_college_mno1.FormattingEnabled = True
-        Me.maineme_chi_edu_college_mno1.Location = New System.Drawing.Point(510, 19)
-        Me.maineme_chi_edu_college_mno1.Name = "maineme_chi_edu_college_mno1"
-        Me.maineme_chi_edu_college_mno1.Size = New System.Drawing.Size(100, 20)
-        Me.maineme_chi_edu_college_mno1.TabIndex = 4
-        Me.maineme_chi_edu_college_mno1.ValueMember = "collenge_name"
-        '
-        'maineme_chi_edu_high_school_mno1
-        '
-        Me.maineme_chi_edu_high_school_mno1.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_1BindingSource, "high_school_mno", True))
-        Me.maineme_chi_edu_high_school_mno1.DataSource = Me.SchoolmstmeBindingSource
-        Me.maineme_chi_edu_high_school_mno1.DisplayMember = "school_name"
-        Me.maineme_chi_edu_high_school_mno1.FormattingEnabled = True
-        Me.maineme_chi_edu_high_school_mno1.Location = New System.Drawing.Point(400, 19)
-        Me.maineme_chi_edu_high_school_mno1.Name = "maineme_chi_edu_high_school_mno1"
-        Me.maineme_chi_edu_high_school_mno1.Size = New System.Drawing.Size(100, 20)
-        Me.maineme_chi_edu_high_school_mno1.TabIndex = 5
-        Me.maineme_chi_edu_high_school_mno1.ValueMember = "school_name"
-        '
-        'maineme_chi_edu_mid_school_mno1
-        '
-        Me.maineme_chi_edu_mid_school_mno1.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_1BindingSource, "mid_school_mno", True))
-        Me.maineme_chi_edu_mid_school_mno1.DataSource = Me.Schoolmstme1BindingSource1
-        Me.maineme_chi_edu_mid_school_mno1.DisplayMember = "school_name"
-        Me.maineme_chi_edu_mid_school_mno1.FormattingEnabled = True
-        Me.maineme_chi_edu_mid_school_mno1.Location = New System.Drawing.Point(290, 19)
-        Me.maineme_chi_edu_mid_school_mno1.Name = "maineme_chi_edu_mid_school_mno1"
-        Me.maineme_chi_edu_mid_school_mno1.Size = New System.Drawing.Size(100, 20)
-        Me.maineme_chi_edu_mid_school_mno1.TabIndex = 6
-        Me.maineme_chi_edu_mid_school_mno1.ValueMember = "school_name"
-        '
-        'maineme_chi_edu_ele_school_mno1
-        '
-        Me.maineme_chi_edu_ele_school_mno1.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_1BindingSource, "ele_school_mno", True))
-        Me.maineme_chi_edu_ele_school_mno1.DataSource = Me.Schoolmstme2BindingSource1
-        Me.maineme_chi_edu_ele_school_mno1.DisplayMember = "school_name"
-        Me.maineme_chi_edu_ele_school_mno1.FormattingEnabled = True
-        Me.maineme_chi_edu_ele_school_mno1.Location = New System.Drawing.Point(180, 19)
-        Me.maineme_chi_edu_ele_school_mno1.Name = "maineme_chi_edu_ele_school_mno1"
-        Me.maineme_chi_edu_ele_school_mno1.Size = New System.Drawing.Size(100, 20)
-        Me.maineme_chi_edu_ele_school_mno1.TabIndex = 7
-        Me.maineme_chi_edu_ele_school_mno1.ValueMember = "school_name"
-        '
-        'maineme_chi_edu_kind_school_mno1
-        '
-        Me.maineme_chi_edu_kind_school_mno1.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_1BindingSource, "kind_school_mno", True))
-        Me.maineme_chi_edu_kind_school_mno1.DataSource = Me.Schoolmstme3BindingSource1
-        Me.maineme_chi_edu_kind_school_mno1.DisplayMember = "school_name"
-        Me.maineme_chi_edu_kind_school_mno1.FormattingEnabled = True
-        Me.maineme_chi_edu_kind_school_mno1.Location = New System.Drawing.Point(70, 19)
-        Me.maineme_chi_edu_kind_school_mno1.Name = "maineme_chi_edu_kind_school_mno1"
-        Me.maineme_chi_edu_kind_school_mno1.Size = New System.Drawing.Size(100, 20)
-        Me.maineme_chi_edu_kind_school_mno1.TabIndex = 8
-        Me.maineme_chi_edu_kind_school_mno1.ValueMember = "school_name"
-        '
-        'maineme_chi_edu_school_type_label1
-        '
-        Me.maineme_chi_edu_school_type_label1.AutoSize = True
-        Me.maineme_chi_edu_school_type_label1.Location = New System.Drawing.Point(5, 24)
-        Me.maineme_chi_edu_school_type_label1.Name = "maineme_chi_edu_school_type_label1"
-        Me.maineme_chi_edu_school_type_label1.Size = New System.Drawing.Size(60, 12)
-        Me.maineme_chi_edu_school_type_label1.TabIndex = 9
-        Me.maineme_chi_edu_school_type_label1.Text = "学校種別"
-        '
-        'maineme_chi_edu_college_label1
-        '
-        Me.maineme_chi_edu_college_label1.AutoSize = True
-        Me.maineme_chi_edu_college_label1.Location = New System.Drawing.Point(510, 3)
-        Me.maineme_chi_edu_college_label1.Name = "maineme_chi_edu_college_label1"
-        Me.maineme_chi_edu_college_label1.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_college_label1.TabIndex = 10
-        Me.maineme_chi_edu_college_label1.Text = "大学"
-        '
-        'maineme_chi_edu_high_school_label1
-        '
-        Me.maineme_chi_edu_high_school_label1.AutoSize = True
-        Me.maineme_chi_edu_high_school_label1.Location = New System.Drawing.Point(400, 3)
-        Me.maineme_chi_edu_high_school_label1.Name = "maineme_chi_edu_high_school_label1"
-        Me.maineme_chi_edu_high_school_label1.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_high_school_label1.TabIndex = 11
-        Me.maineme_chi_edu_high_school_label1.Text = "高校"
-        '
-        'maineme_chi_edu_mid_school_label1
-        '
-        Me.maineme_chi_edu_mid_school_label1.AutoSize = True
-        Me.maineme_chi_edu_mid_school_label1.Location = New System.Drawing.Point(290, 3)
-        Me.maineme_chi_edu_mid_school_label1.Name = "maineme_chi_edu_mid_school_label1"
-        Me.maineme_chi_edu_mid_school_label1.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_mid_school_label1.TabIndex = 12
-        Me.maineme_chi_edu_mid_school_label1.Text = "中学校"
-        '
-        'maineme_chi_edu_ele_school_label1
-        '
-        Me.maineme_chi_edu_ele_school_label1.AutoSize = True
-        Me.maineme_chi_edu_ele_school_label1.Location = New System.Drawing.Point(180, 3)
-        Me.maineme_chi_edu_ele_school_label1.Name = "maineme_chi_edu_ele_school_label1"
-        Me.maineme_chi_edu_ele_school_label1.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_ele_school_label1.TabIndex = 13
-        Me.maineme_chi_edu_ele_school_label1.Text = "小学校"
-        '
-        'maineme_chi_edu_kind_school_label1
-        '
-        Me.maineme_chi_edu_kind_school_label1.AutoSize = True
-        Me.maineme_chi_edu_kind_school_label1.Location = New System.Drawing.Point(70, 3)
-        Me.maineme_chi_edu_kind_school_label1.Name = "maineme_chi_edu_kind_school_label1"
-        Me.maineme_chi_edu_kind_school_label1.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_kind_school_label1.TabIndex = 14
-        Me.maineme_chi_edu_kind_school_label1.Text = "幼稚園"
-        '
-        'maineme_chi_edu_all_val_panel1
-        '
-        Me.maineme_chi_edu_all_val_panel1.Controls.Add(Me.maineme_chi_edu_all_upval_label1)
-        Me.maineme_chi_edu_all_val_panel1.Controls.Add(Me.maineme_chi_edu_all_vals_label1)
-        Me.maineme_chi_edu_all_val_panel1.Location = New System.Drawing.Point(851, 74)
-        Me.maineme_chi_edu_all_val_panel1.Name = "maineme_chi_edu_all_val_panel1"
-        Me.maineme_chi_edu_all_val_panel1.Size = New System.Drawing.Size(97, 46)
-        Me.maineme_chi_edu_all_val_panel1.TabIndex = 11
-        '
-        'maineme_chi_edu_all_upval_label1
-        '
-        Me.maineme_chi_edu_all_upval_label1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_1BindingSource, "upall_val", True))
-        Me.maineme_chi_edu_all_upval_label1.Location = New System.Drawing.Point(3, 30)
-        Me.maineme_chi_edu_all_upval_label1.Name = "maineme_chi_edu_all_upval_label1"
-        Me.maineme_chi_edu_all_upval_label1.Size = New System.Drawing.Size(80, 12)
-        Me.maineme_chi_edu_all_upval_label1.TabIndex = 0
-        '
-        'maineme_chi_edu_all_vals_label1
-        '
-        Me.maineme_chi_edu_all_vals_label1.AutoSize = True
-        Me.maineme_chi_edu_all_vals_label1.Location = New System.Drawing.Point(3, 3)
-        Me.maineme_chi_edu_all_vals_label1.Name = "maineme_chi_edu_all_vals_label1"
-        Me.maineme_chi_edu_all_vals_label1.Size = New System.Drawing.Size(60, 12)
-        Me.maineme_chi_edu_all_vals_label1.TabIndex = 1
-        Me.maineme_chi_edu_all_vals_label1.Text = "合計金額"
+        Me.maineme_chi_edu_all_upval_label3.TabIndex = 2
+        '
+        'maineme_chi_edu4
+        '
+        Me.maineme_chi_edu4.Controls.Add(Me.maineme_chi_edu_grade_label4)
+        Me.maineme_chi_edu4.Controls.Add(Me.maineme_chi_edu_year_label4)
+        Me.maineme_chi_edu4.Controls.Add(Me.maineme_chi_edu_year_text4)
+        Me.maineme_chi_edu4.Controls.Add(Me.maineme_chi_edu_status_label4)
+        Me.maineme_chi_edu4.Controls.Add(Me.maineme_chi_edu_status_combo4)
+        Me.maineme_chi_edu4.Controls.Add(Me.maineme_chi_edu_fs_age_label4)
+        Me.maineme_chi_edu4.Controls.Add(Me.maineme_chi_edu_age_label4)
+        Me.maineme_chi_edu4.Controls.Add(Me.maineme_chi_edu_fsno_label4)
+        Me.maineme_chi_edu4.Controls.Add(Me.maineme_chi_edu_fsno_text4)
+        Me.maineme_chi_edu4.Controls.Add(Me.maineme_chi_edu_school_val_panel4)
+        Me.maineme_chi_edu4.Controls.Add(Me.maineme_chi_edu_school_type_panel4)
+        Me.maineme_chi_edu4.Controls.Add(Me.maineme_chi_edu_all_val_panel4)
+        Me.maineme_chi_edu4.Dock = System.Windows.Forms.DockStyle.Top
+        Me.maineme_chi_edu4.Location = New System.Drawing.Point(6, 422)
+        Me.maineme_chi_edu4.Name = "maineme_chi_edu4"
+        Me.maineme_chi_edu4.Size = New System.Drawing.Size(957, 124)
+        Me.maineme_chi_edu4.TabIndex = 5
+        '
+        'maineme_chi_edu_grade_label4
+        '
+        Me.maineme_chi_edu_grade_label4.AutoSize = True
+        Me.maineme_chi_edu_grade_label4.Location = New System.Drawing.Point(413, 8)
+        Me.maineme_chi_edu_grade_label4.Name = "maineme_chi_edu_grade_label4"
+        Me.maineme_chi_edu_grade_label4.Size = New System.Drawing.Size(30, 12)
+        Me.maineme_chi_edu_grade_label4.TabIndex = 0
+        Me.maineme_chi_edu_grade_label4.Text = "年生"
+        '
+        'maineme_chi_edu_year_label4
+        '
+        Me.maineme_chi_edu_year_label4.AutoSize = True
+        Me.maineme_chi_edu_year_label4.Location = New System.Drawing.Point(351, 8)
+        Me.maineme_chi_edu_year_label4.Name = "maineme_chi_edu_year_label4"
+        Me.maineme_chi_edu_year_label4.Size = New System.Drawing.Size(30, 12)
+        Me.maineme_chi_edu_year_label4.TabIndex = 1
+        Me.maineme_chi_edu_year_label4.Text = "学年"
+        '
+        'maineme_chi_edu_year_text4
+        '
+        Me.maineme_chi_edu_year_text4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_4BindingSource, "sch_status_grade", True))
+        Me.maineme_chi_edu_year_text4.Location = New System.Drawing.Point(387, 8)
+        Me.maineme_chi_edu_year_text4.Name = "maineme_chi_edu_year_text4"
+        Me.maineme_chi_edu_year_text4.Size = New System.Drawing.Size(20, 12)
+        Me.maineme_chi_edu_year_text4.TabIndex = 2
+        '
+        'maineme_chi_edu_status_label4
+        '
+        Me.maineme_chi_edu_status_label4.AutoSize = True
+        Me.maineme_chi_edu_status_label4.Location = New System.Drawing.Point(229, 8)
+        Me.maineme_chi_edu_status_label4.Name = "maineme_chi_edu_status_label4"
+        Me.maineme_chi_edu_status_label4.Size = New System.Drawing.Size(50, 12)
+        Me.maineme_chi_edu_status_label4.TabIndex = 3
+        Me.maineme_chi_edu_status_label4.Text = "就学状況"
+        '
+        'maineme_chi_edu_status_combo4
+        '
+        Me.maineme_chi_edu_status_combo4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_4BindingSource, "sch_status_mno", True))
+        Me.maineme_chi_edu_status_combo4.Location = New System.Drawing.Point(285, 8)
+        Me.maineme_chi_edu_status_combo4.Name = "maineme_chi_edu_status_combo4"
+        Me.maineme_chi_edu_status_combo4.Size = New System.Drawing.Size(60, 12)
+        Me.maineme_chi_edu_status_combo4.TabIndex = 4
+        '
+        'maineme_chi_edu_fs_age_label4
+        '
+        Me.maineme_chi_edu_fs_age_label4.AutoSize = True
+        Me.maineme_chi_edu_fs_age_label4.Location = New System.Drawing.Point(183, 8)
+        Me.maineme_chi_edu_fs_age_label4.Name = "maineme_chi_edu_fs_age_label4"
+        Me.maineme_chi_edu_fs_age_label4.Size = New System.Drawing.Size(40, 12)
+        Me.maineme_chi_edu_fs_age_label4.TabIndex = 5
+        '
+        'maineme_chi_edu_age_label4
+        '
+        Me.maineme_chi_edu_age_label4.AutoSize = True
+        Me.maineme_chi_edu_age_label4.Location = New System.Drawing.Point(147, 8)
+        Me.maineme_chi_edu_age_label4.Name = "maineme_chi_edu_age_label4"
+        Me.maineme_chi_edu_age_label4.Size = New System.Drawing.Size(30, 12)
+        Me.maineme_chi_edu_age_label4.TabIndex = 6
+        Me.maineme_chi_edu_age_label4.Text = "年齢"
+        '
+        'maineme_chi_edu_fsno_label4
+        '
+        Me.maineme_chi_edu_fsno_label4.AutoSize = True
+        Me.maineme_chi_edu_fsno_label4.Location = New System.Drawing.Point(5, 8)
+        Me.maineme_chi_edu_fsno_label4.Name = "maineme_chi_edu_fsno_label4"
+        Me.maineme_chi_edu_fsno_label4.Size = New System.Drawing.Size(40, 12)
+        Me.maineme_chi_edu_fsno_label4.TabIndex = 7
+        Me.maineme_chi_edu_fsno_label4.Text = "お子様"
+        '
+        'maineme_chi_edu_fsno_text4
+        '
+        Me.maineme_chi_edu_fsno_text4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_4BindingSource, "child_edu_fs_no", True))
+        Me.maineme_chi_edu_fsno_text4.Location = New System.Drawing.Point(51, 8)
+        Me.maineme_chi_edu_fsno_text4.Name = "maineme_chi_edu_fsno_text4"
+        Me.maineme_chi_edu_fsno_text4.Size = New System.Drawing.Size(90, 12)
+        Me.maineme_chi_edu_fsno_text4.TabIndex = 8
+        '
+        'maineme_chi_edu_school_val_panel4
+        '
+        Me.maineme_chi_edu_school_val_panel4.Controls.Add(Me.maineme_chi_edu_kind_school_val4)
+        Me.maineme_chi_edu_school_val_panel4.Controls.Add(Me.maineme_chi_edu_colleges_val_label4)
+        Me.maineme_chi_edu_school_val_panel4.Controls.Add(Me.maineme_chi_edu_college_val_det_btn4)
+        Me.maineme_chi_edu_school_val_panel4.Controls.Add(Me.maineme_chi_edu_college_val_label4)
+        Me.maineme_chi_edu_school_val_panel4.Controls.Add(Me.maineme_chi_edu_high_val_det_btn4)
+        Me.maineme_chi_edu_school_val_panel4.Controls.Add(Me.maineme_chi_edu_high_val_label4)
+        Me.maineme_chi_edu_school_val_panel4.Controls.Add(Me.maineme_chi_edu_mid_val_det_btn4)
+        Me.maineme_chi_edu_school_val_panel4.Controls.Add(Me.maineme_chi_edu_mid_val_label4)
+        Me.maineme_chi_edu_school_val_panel4.Controls.Add(Me.maineme_chi_edu_ele_val_det_btn4)
+        Me.maineme_chi_edu_school_val_panel4.Controls.Add(Me.maineme_chi_edu_ele_val_label4)
+        Me.maineme_chi_edu_school_val_panel4.Controls.Add(Me.maineme_chi_edu_kind_val_det_btn4)
+        Me.maineme_chi_edu_school_val_panel4.Controls.Add(Me.maineme_chi_edu_kind_val_label4)
+        Me.maineme_chi_edu_school_val_panel4.Controls.Add(Me.maineme_chi_edu_school_val_label4)
+        Me.maineme_chi_edu_school_val_panel4.Controls.Add(Me.maineme_chi_edu_ele_school_val4)
+        Me.maineme_chi_edu_school_val_panel4.Controls.Add(Me.maineme_chi_edu_mid_school_val4)
+        Me.maineme_chi_edu_school_val_panel4.Controls.Add(Me.maineme_chi_edu_high_school_val4)
+        Me.maineme_chi_edu_school_val_panel4.Controls.Add(Me.maineme_chi_edu_college_school_val4)
+        Me.maineme_chi_edu_school_val_panel4.Controls.Add(Me.maineme_chi_edu_school_test_val_btn4)
+        Me.maineme_chi_edu_school_val_panel4.Location = New System.Drawing.Point(3, 74)
+        Me.maineme_chi_edu_school_val_panel4.Name = "maineme_chi_edu_school_val_panel4"
+        Me.maineme_chi_edu_school_val_panel4.Size = New System.Drawing.Size(845, 46)
+        Me.maineme_chi_edu_school_val_panel4.TabIndex = 9
+        '
+        'maineme_chi_edu_kind_school_val4
+        '
+        Me.maineme_chi_edu_kind_school_val4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_4BindingSource, "kind_school_val", True))
+        Me.maineme_chi_edu_kind_school_val4.Location = New System.Drawing.Point(70, 19)
+        Me.maineme_chi_edu_kind_school_val4.Name = "maineme_chi_edu_kind_school_val4"
+        Me.maineme_chi_edu_kind_school_val4.Size = New System.Drawing.Size(58, 19)
+        Me.maineme_chi_edu_kind_school_val4.TabIndex = 0
+        '
+        'maineme_chi_edu_colleges_val_label4
+        '
+        Me.maineme_chi_edu_colleges_val_label4.AutoSize = True
+        Me.maineme_chi_edu_colleges_val_label4.Location = New System.Drawing.Point(620, 3)
+        Me.maineme_chi_edu_colleges_val_label4.Name = "maineme_chi_edu_colleges_val_label4"
+        Me.maineme_chi_edu_colleges_val_label4.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_colleges_val_label4.TabIndex = 1
+        Me.maineme_chi_edu_colleges_val_label4.Text = "大学等"
+        '
+        'maineme_chi_edu_college_val_det_btn4
+        '
+        Me.maineme_chi_edu_college_val_det_btn4.Location = New System.Drawing.Point(570, 18)
+        Me.maineme_chi_edu_college_val_det_btn4.Name = "maineme_chi_edu_college_val_det_btn4"
+        Me.maineme_chi_edu_college_val_det_btn4.Size = New System.Drawing.Size(40, 21)
+        Me.maineme_chi_edu_college_val_det_btn4.TabIndex = 2
+        Me.maineme_chi_edu_college_val_det_btn4.Text = "詳細"
+        Me.maineme_chi_edu_college_val_det_btn4.UseVisualStyleBackColor = True
+        '
+        'maineme_chi_edu_college_val_label4
+        '
+        Me.maineme_chi_edu_college_val_label4.AutoSize = True
+        Me.maineme_chi_edu_college_val_label4.Location = New System.Drawing.Point(510, 3)
+        Me.maineme_chi_edu_college_val_label4.Name = "maineme_chi_edu_college_val_label4"
+        Me.maineme_chi_edu_college_val_label4.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_college_val_label4.TabIndex = 3
+        Me.maineme_chi_edu_college_val_label4.Text = "大学"
+        '
+        'maineme_chi_edu_high_val_det_btn4
+        '
+        Me.maineme_chi_edu_high_val_det_btn4.Location = New System.Drawing.Point(460, 18)
+        Me.maineme_chi_edu_high_val_det_btn4.Name = "maineme_chi_edu_high_val_det_btn4"
+        Me.maineme_chi_edu_high_val_det_btn4.Size = New System.Drawing.Size(40, 21)
+        Me.maineme_chi_edu_high_val_det_btn4.TabIndex = 4
+        Me.maineme_chi_edu_high_val_det_btn4.Text = "詳細"
+        Me.maineme_chi_edu_high_val_det_btn4.UseVisualStyleBackColor = True
+        '
+        'maineme_chi_edu_high_val_label4
+        '
+        Me.maineme_chi_edu_high_val_label4.AutoSize = True
+        Me.maineme_chi_edu_high_val_label4.Location = New System.Drawing.Point(400, 3)
+        Me.maineme_chi_edu_high_val_label4.Name = "maineme_chi_edu_high_val_label4"
+        Me.maineme_chi_edu_high_val_label4.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_high_val_label4.TabIndex = 5
+        Me.maineme_chi_edu_high_val_label4.Text = "高校"
+        '
+        'maineme_chi_edu_mid_val_det_btn4
+        '
+        Me.maineme_chi_edu_mid_val_det_btn4.Location = New System.Drawing.Point(350, 18)
+        Me.maineme_chi_edu_mid_val_det_btn4.Name = "maineme_chi_edu_mid_val_det_btn4"
+        Me.maineme_chi_edu_mid_val_det_btn4.Size = New System.Drawing.Size(40, 21)
+        Me.maineme_chi_edu_mid_val_det_btn4.TabIndex = 6
+        Me.maineme_chi_edu_mid_val_det_btn4.Text = "詳細"
+        Me.maineme_chi_edu_mid_val_det_btn4.UseVisualStyleBackColor = True
+        '
+        'maineme_chi_edu_mid_val_label4
+        '
+        Me.maineme_chi_edu_mid_val_label4.AutoSize = True
+        Me.maineme_chi_edu_mid_val_label4.Location = New System.Drawing.Point(290, 3)
+        Me.maineme_chi_edu_mid_val_label4.Name = "maineme_chi_edu_mid_val_label4"
+        Me.maineme_chi_edu_mid_val_label4.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_mid_val_label4.TabIndex = 7
+        Me.maineme_chi_edu_mid_val_label4.Text = "中学校"
+        '
+        'maineme_chi_edu_ele_val_det_btn4
+        '
+        Me.maineme_chi_edu_ele_val_det_btn4.Location = New System.Drawing.Point(240, 18)
+        Me.maineme_chi_edu_ele_val_det_btn4.Name = "maineme_chi_edu_ele_val_det_btn4"
+        Me.maineme_chi_edu_ele_val_det_btn4.Size = New System.Drawing.Size(40, 21)
+        Me.maineme_chi_edu_ele_val_det_btn4.TabIndex = 8
+        Me.maineme_chi_edu_ele_val_det_btn4.Text = "詳細"
+        Me.maineme_chi_edu_ele_val_det_btn4.UseVisualStyleBackColor = True
+        '
+        'maineme_chi_edu_ele_val_label4
+        '
+        Me.maineme_chi_edu_ele_val_label4.AutoSize = True
+        Me.maineme_chi_edu_ele_val_label4.Location = New System.Drawing.Point(180, 3)
+        Me.maineme_chi_edu_ele_val_label4.Name = "maineme_chi_edu_ele_val_label4"
+        Me.maineme_chi_edu_ele_val_label4.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_ele_val_label4.TabIndex = 9
+        Me.maineme_chi_edu_ele_val_label4.Text = "小学校"
+        '
+        'maineme_chi_edu_kind_val_det_btn4
+        '
+        Me.maineme_chi_edu_kind_val_det_btn4.Location = New System.Drawing.Point(130, 18)
+        Me.maineme_chi_edu_kind_val_det_btn4.Name = "maineme_chi_edu_kind_val_det_btn4"
+        Me.maineme_chi_edu_kind_val_det_btn4.Size = New System.Drawing.Size(40, 21)
+        Me.maineme_chi_edu_kind_val_det_btn4.TabIndex = 10
+        Me.maineme_chi_edu_kind_val_det_btn4.Text = "詳細"
+        Me.maineme_chi_edu_kind_val_det_btn4.UseVisualStyleBackColor = True
+        '
+        'maineme_chi_edu_kind_val_label4
+        '
+        Me.maineme_chi_edu_kind_val_label4.AutoSize = True
+        Me.maineme_chi_edu_kind_val_label4.Location = New System.Drawing.Point(70, 3)
+        Me.maineme_chi_edu_kind_val_label4.Name = "maineme_chi_edu_kind_val_label4"
+        Me.maineme_chi_edu_kind_val_label4.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_kind_val_label4.TabIndex = 11
+        Me.maineme_chi_edu_kind_val_label4.Text = "幼稚園"
+        '
+        'maineme_chi_edu_school_val_label4
+        '
+        Me.maineme_chi_edu_school_val_label4.AutoSize = True
+        Me.maineme_chi_edu_school_val_label4.Location = New System.Drawing.Point(5, 24)
+        Me.maineme_chi_edu_school_val_label4.Name = "maineme_chi_edu_school_val_label4"
+        Me.maineme_chi_edu_school_val_label4.Size = New System.Drawing.Size(60, 12)
+        Me.maineme_chi_edu_school_val_label4.TabIndex = 12
+        Me.maineme_chi_edu_school_val_label4.Text = "教育費"
+        '
+        'maineme_chi_edu_ele_school_val4
+        '
+        Me.maineme_chi_edu_ele_school_val4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_4BindingSource, "ele_school_val", True))
+        Me.maineme_chi_edu_ele_school_val4.Location = New System.Drawing.Point(180, 19)
+        Me.maineme_chi_edu_ele_school_val4.Name = "maineme_chi_edu_ele_school_val4"
+        Me.maineme_chi_edu_ele_school_val4.Size = New System.Drawing.Size(58, 19)
+        Me.maineme_chi_edu_ele_school_val4.TabIndex = 13
+        '
+        'maineme_chi_edu_mid_school_val4
+        '
+        Me.maineme_chi_edu_mid_school_val4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_4BindingSource, "mid_school_val", True))
+        Me.maineme_chi_edu_mid_school_val4.Location = New System.Drawing.Point(290, 19)
+        Me.maineme_chi_edu_mid_school_val4.Name = "maineme_chi_edu_mid_school_val4"
+        Me.maineme_chi_edu_mid_school_val4.Size = New System.Drawing.Size(58, 19)
+        Me.maineme_chi_edu_mid_school_val4.TabIndex = 14
+        '
+        'maineme_chi_edu_high_school_val4
+        '
+        Me.maineme_chi_edu_high_school_val4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_4BindingSource, "high_school_val", True))
+        Me.maineme_chi_edu_high_school_val4.Location = New System.Drawing.Point(400, 19)
+        Me.maineme_chi_edu_high_school_val4.Name = "maineme_chi_edu_high_school_val4"
+        Me.maineme_chi_edu_high_school_val4.Size = New System.Drawing.Size(58, 19)
+        Me.maineme_chi_edu_high_school_val4.TabIndex = 15
+        '
+        'maineme_chi_edu_college_school_val4
+        '
+        Me.maineme_chi_edu_college_school_val4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_4BindingSource, "univ_school_val", True))
+        Me.maineme_chi_edu_college_school_val4.Location = New System.Drawing.Point(510, 19)
+        Me.maineme_chi_edu_college_school_val4.Name = "maineme_chi_edu_college_school_val4"
+        Me.maineme_chi_edu_college_school_val4.Size = New System.Drawing.Size(58, 19)
+        Me.maineme_chi_edu_college_school_val4.TabIndex = 16
+        '
+        'maineme_chi_edu_school_test_val_btn4
+        '
+        Me.maineme_chi_edu_school_test_val_btn4.Location = New System.Drawing.Point(620, 17)
+        Me.maineme_chi_edu_school_test_val_btn4.Name = "maineme_chi_edu_school_test_val_btn4"
+        Me.maineme_chi_edu_school_test_val_btn4.Size = New System.Drawing.Size(100, 23)
+        Me.maineme_chi_edu_school_test_val_btn4.TabIndex = 17
+        Me.maineme_chi_edu_school_test_val_btn4.Text = "教育費参考資料"
+        Me.maineme_chi_edu_school_test_val_btn4.UseVisualStyleBackColor = True
+        '
+        'maineme_chi_edu_school_type_panel4
+        '
+        Me.maineme_chi_edu_school_type_panel4.Controls.Add(Me.maineme_chi_edu_area_mno4)
+        Me.maineme_chi_edu_school_type_panel4.Controls.Add(Me.maineme_chi_edu_area_label4)
+        Me.maineme_chi_edu_school_type_panel4.Controls.Add(Me.maineme_chi_edu_study_mno4)
+        Me.maineme_chi_edu_school_type_panel4.Controls.Add(Me.maineme_chi_edu_colleges_label4)
+        Me.maineme_chi_edu_school_type_panel4.Controls.Add(Me.maineme_chi_edu_college_mno4)
+        Me.maineme_chi_edu_school_type_panel4.Controls.Add(Me.maineme_chi_edu_high_school_mno4)
+        Me.maineme_chi_edu_school_type_panel4.Controls.Add(Me.maineme_chi_edu_mid_school_mno4)
+        Me.maineme_chi_edu_school_type_panel4.Controls.Add(Me.maineme_chi_edu_ele_school_mno4)
+        Me.maineme_chi_edu_school_type_panel4.Controls.Add(Me.maineme_chi_edu_kind_school_mno4)
+        Me.maineme_chi_edu_school_type_panel4.Controls.Add(Me.maineme_chi_edu_school_type_label4)
+        Me.maineme_chi_edu_school_type_panel4.Controls.Add(Me.maineme_chi_edu_college_label4)
+        Me.maineme_chi_edu_school_type_panel4.Controls.Add(Me.maineme_chi_edu_high_school_label4)
+        Me.maineme_chi_edu_school_type_panel4.Controls.Add(Me.maineme_chi_edu_mid_school_label4)
+        Me.maineme_chi_edu_school_type_panel4.Controls.Add(Me.maineme_chi_edu_ele_school_label4)
+        Me.maineme_chi_edu_school_type_panel4.Controls.Add(Me.maineme_chi_edu_kind_school_label4)
+        Me.maineme_chi_edu_school_type_panel4.Location = New System.Drawing.Point(3, 26)
+        Me.maineme_chi_edu_school_type_panel4.Name = "maineme_chi_edu_school_type_panel4"
+        Me.maineme_chi_edu_school_type_panel4.Size = New System.Drawing.Size(947, 46)
+        Me.maineme_chi_edu_school_type_panel4.TabIndex = 10
+        '
+        'maineme_chi_edu_area_mno4
+        '
+        Me.maineme_chi_edu_area_mno4.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_4BindingSource, "area_mno", True))
+        Me.maineme_chi_edu_area_mno4.DataSource = Me.Areamst31BindingSource
+        Me.maineme_chi_edu_area_mno4.DisplayMember = "area_name"
+        Me.maineme_chi_edu_area_mno4.FormattingEnabled = True
+        Me.maineme_chi_edu_area_mno4.Location = New System.Drawing.Point(730, 19)
+        Me.maineme_chi_edu_area_mno4.Name = "maineme_chi_edu_area_mno4"
+        Me.maineme_chi_edu_area_mno4.Size = New System.Drawing.Size(100, 20)
+        Me.maineme_chi_edu_area_mno4.TabIndex = 0
+        Me.maineme_chi_edu_area_mno4.ValueMember = "area_name"
+        '
+        'maineme_chi_edu_area_label4
+        '
+        Me.maineme_chi_edu_area_label4.AutoSize = True
+        Me.maineme_chi_edu_area_label4.Location = New System.Drawing.Point(730, 3)
+        Me.maineme_chi_edu_area_label4.Name = "maineme_chi_edu_area_label4"
+        Me.maineme_chi_edu_area_label4.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_area_label4.TabIndex = 1
+        Me.maineme_chi_edu_area_label4.Text = "住まい"
+        '
+        'maineme_chi_edu_study_mno4
+        '
+        Me.maineme_chi_edu_study_mno4.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_4BindingSource, "study_mno", True))
+        Me.maineme_chi_edu_study_mno4.DataSource = Me.Studymst31BindingSource
+        Me.maineme_chi_edu_study_mno4.DisplayMember = "study_name"
+        Me.maineme_chi_edu_study_mno4.FormattingEnabled = True
+        Me.maineme_chi_edu_study_mno4.Location = New System.Drawing.Point(620, 19)
+        Me.maineme_chi_edu_study_mno4.Name = "maineme_chi_edu_study_mno4"
+        Me.maineme_chi_edu_study_mno4.Size = New System.Drawing.Size(100, 20)
+        Me.maineme_chi_edu_study_mno4.TabIndex = 2
+        Me.maineme_chi_edu_study_mno4.ValueMember = "study_name"
+        '
+        'maineme_chi_edu_colleges_label4
+        '
+        Me.maineme_chi_edu_colleges_label4.AutoSize = True
+        Me.maineme_chi_edu_colleges_label4.Location = New System.Drawing.Point(620, 3)
+        Me.maineme_chi_edu_colleges_label4.Name = "maineme_chi_edu_colleges_label4"
+        Me.maineme_chi_edu_colleges_label4.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_colleges_label4.TabIndex = 3
+        Me.maineme_chi_edu_colleges_label4.Text = "学部"
+        '
+        'maineme_chi_edu_college_mno4
+        '
+        Me.maineme_chi_edu_college_mno4.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_4BindingSource, "collenge_mno", True))
+        Me.maineme_chi_edu_college_mno4.DataSource = Me.Collengemst31BindingSource
+        Me.maineme_chi_edu_college_mno4.DisplayMember = "collenge_name"
+        Me.maineme_chi_edu_college_mno4.FormattingEnabled = True
+        Me.maineme_chi_edu_college_mno4.Location = New System.Drawing.Point(510, 19)
+        Me.maineme_chi_edu_college_mno4.Name = "maineme_chi_edu_college_mno4"
+        Me.maineme_chi_edu_college_mno4.Size = New System.Drawing.Size(100, 20)
+        Me.maineme_chi_edu_college_mno4.TabIndex = 4
+        Me.maineme_chi_edu_college_mno4.ValueMember = "collenge_name"
+        '
+        'maineme_chi_edu_high_school_mno4
+        '
+        Me.maineme_chi_edu_high_school_mno4.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_4BindingSource, "high_school_mno", True))
+        Me.maineme_chi_edu_high_school_mno4.DataSource = Me.Schoolmstme3BindingSource
+        Me.maineme_chi_edu_high_school_mno4.DisplayMember = "school_name"
+        Me.maineme_chi_edu_high_school_mno4.FormattingEnabled = True
+        Me.maineme_chi_edu_high_school_mno4.Location = New System.Drawing.Point(400, 19)
+        Me.maineme_chi_edu_high_school_mno4.Name = "maineme_chi_edu_high_school_mno4"
+        Me.maineme_chi_edu_high_school_mno4.Size = New System.Drawing.Size(100, 20)
+        Me.maineme_chi_edu_high_school_mno4.TabIndex = 5
+        Me.maineme_chi_edu_high_school_mno4.ValueMember = "school_name"
+        '
+        'maineme_chi_edu_mid_school_mno4
+        '
+        Me.maineme_chi_edu_mid_school_mno4.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_4BindingSource, "mid_school_mno", True))
+        Me.maineme_chi_edu_mid_school_mno4.DataSource = Me.Schoolmstme31BindingSource
+        Me.maineme_chi_edu_mid_school_mno4.DisplayMember = "school_name"
+        Me.maineme_chi_edu_mid_school_mno4.FormattingEnabled = True
+        Me.maineme_chi_edu_mid_school_mno4.Location = New System.Drawing.Point(290, 19)
+        Me.maineme_chi_edu_mid_school_mno4.Name = "maineme_chi_edu_mid_school_mno4"
+        Me.maineme_chi_edu_mid_school_mno4.Size = New System.Drawing.Size(100, 20)
+        Me.maineme_chi_edu_mid_school_mno4.TabIndex = 6
+        Me.maineme_chi_edu_mid_school_mno4.ValueMember = "school_name"
+        '
+        'maineme_chi_edu_ele_school_mno4
+        '
+        Me.maineme_chi_edu_ele_school_mno4.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_4BindingSource, "ele_school_mno", True))
+        Me.maineme_chi_edu_ele_school_mno4.DataSource = Me.Schoolmstme32BindingSource
+        Me.maineme_chi_edu_ele_school_mno4.DisplayMember = "school_name"
+        Me.maineme_chi_edu_ele_school_mno4.FormattingEnabled = True
+        Me.maineme_chi_edu_ele_school_mno4.Location = New System.Drawing.Point(180, 19)
+        Me.maineme_chi_edu_ele_school_mno4.Name = "maineme_chi_edu_ele_school_mno4"
+        Me.maineme_chi_edu_ele_school_mno4.Size = New System.Drawing.Size(100, 20)
+        Me.maineme_chi_edu_ele_school_mno4.TabIndex = 7
+        Me.maineme_chi_edu_ele_school_mno4.ValueMember = "school_name"
+        '
+        'maineme_chi_edu_kind_school_mno4
+        '
+        Me.maineme_chi_edu_kind_school_mno4.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_4BindingSource, "kind_school_mno", True))
+        Me.maineme_chi_edu_kind_school_mno4.DataSource = Me.Schoolmstme33BindingSource
+        Me.maineme_chi_edu_kind_school_mno4.DisplayMember = "school_name"
+        Me.maineme_chi_edu_kind_school_mno4.FormattingEnabled = True
+        Me.maineme_chi_edu_kind_school_mno4.Location = New System.Drawing.Point(70, 19)
+        Me.maineme_chi_edu_kind_school_mno4.Name = "maineme_chi_edu_kind_school_mno4"
+        Me.maineme_chi_edu_kind_school_mno4.Size = New System.Drawing.Size(100, 20)
+        Me.maineme_chi_edu_kind_school_mno4.TabIndex = 8
+        Me.maineme_chi_edu_kind_school_mno4.ValueMember = "school_name"
+        '
+        'maineme_chi_edu_school_type_label4
+        '
+        Me.maineme_chi_edu_school_type_label4.AutoSize = True
+        Me.maineme_chi_edu_school_type_label4.Location = New System.Drawing.Point(5, 24)
+        Me.maineme_chi_edu_school_type_label4.Name = "maineme_chi_edu_school_type_label4"
+        Me.maineme_chi_edu_school_type_label4.Size = New System.Drawing.Size(60, 12)
+        Me.maineme_chi_edu_school_type_label4.TabIndex = 9
+        Me.maineme_chi_edu_school_type_label4.Text = "学校種別"
+        '
+        'maineme_chi_edu_college_label4
+        '
+        Me.maineme_chi_edu_college_label4.AutoSize = True
+        Me.maineme_chi_edu_college_label4.Location = New System.Drawing.Point(510, 3)
+        Me.maineme_chi_edu_college_label4.Name = "maineme_chi_edu_college_label4"
+        Me.maineme_chi_edu_college_label4.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_college_label4.TabIndex = 10
+        Me.maineme_chi_edu_college_label4.Text = "大学"
+        '
+        'maineme_chi_edu_high_school_label4
+        '
+        Me.maineme_chi_edu_high_school_label4.AutoSize = True
+        Me.maineme_chi_edu_high_school_label4.Location = New System.Drawing.Point(400, 3)
+        Me.maineme_chi_edu_high_school_label4.Name = "maineme_chi_edu_high_school_label4"
+        Me.maineme_chi_edu_high_school_label4.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_high_school_label4.TabIndex = 11
+        Me.maineme_chi_edu_high_school_label4.Text = "高校"
+        '
+        'maineme_chi_edu_mid_school_label4
+        '
+        Me.maineme_chi_edu_mid_school_label4.AutoSize = True
+        Me.maineme_chi_edu_mid_school_label4.Location = New System.Drawing.Point(290, 3)
+        Me.maineme_chi_edu_mid_school_label4.Name = "maineme_chi_edu_mid_school_label4"
+        Me.maineme_chi_edu_mid_school_label4.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_mid_school_label4.TabIndex = 12
+        Me.maineme_chi_edu_mid_school_label4.Text = "中学校"
+        '
+        'maineme_chi_edu_ele_school_label4
+        '
+        Me.maineme_chi_edu_ele_school_label4.AutoSize = True
+        Me.maineme_chi_edu_ele_school_label4.Location = New System.Drawing.Point(180, 3)
+        Me.maineme_chi_edu_ele_school_label4.Name = "maineme_chi_edu_ele_school_label4"
+        Me.maineme_chi_edu_ele_school_label4.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_ele_school_label4.TabIndex = 13
+        Me.maineme_chi_edu_ele_school_label4.Text = "小学校"
+        '
+        'maineme_chi_edu_kind_school_label4
+        '
+        Me.maineme_chi_edu_kind_school_label4.AutoSize = True
+        Me.maineme_chi_edu_kind_school_label4.Location = New System.Drawing.Point(70, 3)
+        Me.maineme_chi_edu_kind_school_label4.Name = "maineme_chi_edu_kind_school_label4"
+        Me.maineme_chi_edu_kind_school_label4.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_kind_school_label4.TabIndex = 14
+        Me.maineme_chi_edu_kind_school_label4.Text = "幼稚園"
+        '
+        'maineme_chi_edu_all_val_panel4
+        '
+        Me.maineme_chi_edu_all_val_panel4.Controls.Add(Me.maineme_chi_edu_all_vals_label4)
+        Me.maineme_chi_edu_all_val_panel4.Controls.Add(Me.maineme_chi_edu_all_val_label4)
+        Me.maineme_chi_edu_all_val_panel4.Controls.Add(Me.maineme_chi_edu_all_upval_label4)
+        Me.maineme_chi_edu_all_val_panel4.Location = New System.Drawing.Point(851, 74)
+        Me.maineme_chi_edu_all_val_panel4.Name = "maineme_chi_edu_all_val_panel4"
+        Me.maineme_chi_edu_all_val_panel4.Size = New System.Drawing.Size(97, 46)
+        Me.maineme_chi_edu_all_val_panel4.TabIndex = 11
+        '
+        'maineme_chi_edu_all_vals_label4
+        '
+        Me.maineme_chi_edu_all_vals_label4.AutoSize = True
+        Me.maineme_chi_edu_all_vals_label4.Location = New System.Drawing.Point(3, 3)
+        Me.maineme_chi_edu_all_vals_label4.Name = "maineme_chi_edu_all_vals_label4"
+        Me.maineme_chi_edu_all_vals_label4.Size = New System.Drawing.Size(60, 12)
+        Me.maineme_chi_edu_all_vals_label4.TabIndex = 0
+        Me.maineme_chi_edu_all_vals_label4.Text = "合計金額"
+        '
+        'maineme_chi_edu_all_val_label4
+        '
+        Me.maineme_chi_edu_all_val_label4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_4BindingSource, "all_val", True))
+        Me.maineme_chi_edu_all_val_label4.Location = New System.Drawing.Point(3, 17)
+        Me.maineme_chi_edu_all_val_label4.Name = "maineme_chi_edu_all_val_label4"
+        Me.maineme_chi_edu_all_val_label4.Size = New System.Drawing.Size(80, 12)
+        Me.maineme_chi_edu_all_val_label4.TabIndex = 1
+        '
+        'maineme_chi_edu_all_upval_label4
+        '
+        Me.maineme_chi_edu_all_upval_label4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_4BindingSource, "upall_val", True))
+        Me.maineme_chi_edu_all_upval_label4.Location = New System.Drawing.Point(3, 30)
+        Me.maineme_chi_edu_all_upval_label4.Name = "maineme_chi_edu_all_upval_label4"
+        Me.maineme_chi_edu_all_upval_label4.Size = New System.Drawing.Size(80, 12)
+        Me.maineme_chi_edu_all_upval_label4.TabIndex = 2
+        '
+        'maineme_chi_edu5
+        '
+        Me.maineme_chi_edu5.Controls.Add(Me.maineme_chi_edu_grade_label5)
+        Me.maineme_chi_edu5.Controls.Add(Me.maineme_chi_edu_year_label5)
+        Me.maineme_chi_edu5.Controls.Add(Me.maineme_chi_edu_year_text5)
+        Me.maineme_chi_edu5.Controls.Add(Me.maineme_chi_edu_status_label5)
+        Me.maineme_chi_edu5.Controls.Add(Me.maineme_chi_edu_status_combo5)
+        Me.maineme_chi_edu5.Controls.Add(Me.maineme_chi_edu_fs_age_label5)
+        Me.maineme_chi_edu5.Controls.Add(Me.maineme_chi_edu_age_label5)
+        Me.maineme_chi_edu5.Controls.Add(Me.maineme_chi_edu_fsno_label5)
+        Me.maineme_chi_edu5.Controls.Add(Me.maineme_chi_edu_fsno_text5)
+        Me.maineme_chi_edu5.Controls.Add(Me.maineme_chi_edu_school_val_panel5)
+        Me.maineme_chi_edu5.Controls.Add(Me.maineme_chi_edu_school_type_panel5)
+        Me.maineme_chi_edu5.Controls.Add(Me.maineme_chi_edu_all_val_panel5)
+        Me.maineme_chi_edu5.Dock = System.Windows.Forms.DockStyle.Top
+        Me.maineme_chi_edu5.Location = New System.Drawing.Point(6, 550)
+        Me.maineme_chi_edu5.Name = "maineme_chi_edu5"
+        Me.maineme_chi_edu5.Size = New System.Drawing.Size(957, 124)
+        Me.maineme_chi_edu5.TabIndex = 6
+        '
+        'maineme_chi_edu_grade_label5
+        '
+        Me.maineme_chi_edu_grade_label5.AutoSize = True
+        Me.maineme_chi_edu_grade_label5.Location = New System.Drawing.Point(413, 8)
+        Me.maineme_chi_edu_grade_label5.Name = "maineme_chi_edu_grade_label5"
+        Me.maineme_chi_edu_grade_label5.Size = New System.Drawing.Size(30, 12)
+        Me.maineme_chi_edu_grade_label5.TabIndex = 0
+        Me.maineme_chi_edu_grade_label5.Text = "年生"
+        '
+        'maineme_chi_edu_year_label5
+        '
+        Me.maineme_chi_edu_year_label5.AutoSize = True
+        Me.maineme_chi_edu_year_label5.Location = New System.Drawing.Point(351, 8)
+        Me.maineme_chi_edu_year_label5.Name = "maineme_chi_edu_year_label5"
+        Me.maineme_chi_edu_year_label5.Size = New System.Drawing.Size(30, 12)
+        Me.maineme_chi_edu_year_label5.TabIndex = 1
+        Me.maineme_chi_edu_year_label5.Text = "学年"
+        '
+        'maineme_chi_edu_year_text5
+        '
+        Me.maineme_chi_edu_year_text5.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_5BindingSource, "sch_status_grade", True))
+        Me.maineme_chi_edu_year_text5.Location = New System.Drawing.Point(387, 8)
+        Me.maineme_chi_edu_year_text5.Name = "maineme_chi_edu_year_text5"
+        Me.maineme_chi_edu_year_text5.Size = New System.Drawing.Size(20, 12)
+        Me.maineme_chi_edu_year_text5.TabIndex = 2
+        '
+        'maineme_chi_edu_status_label5
+        '
+        Me.maineme_chi_edu_status_label5.AutoSize = True
+        Me.maineme_chi_edu_status_label5.Location = New System.Drawing.Point(229, 8)
+        Me.maineme_chi_edu_status_label5.Name = "maineme_chi_edu_status_label5"
+        Me.maineme_chi_edu_status_label5.Size = New System.Drawing.Size(50, 12)
+        Me.maineme_chi_edu_status_label5.TabIndex = 3
+        Me.maineme_chi_edu_status_label5.Text = "就学状況"
+        '
+        'maineme_chi_edu_status_combo5
+        '
+        Me.maineme_chi_edu_status_combo5.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_5BindingSource, "sch_status_mno", True))
+        Me.maineme_chi_edu_status_combo5.Location = New System.Drawing.Point(285, 8)
+        Me.maineme_chi_edu_status_combo5.Name = "maineme_chi_edu_status_combo5"
+        Me.maineme_chi_edu_status_combo5.Size = New System.Drawing.Size(60, 12)
+        Me.maineme_chi_edu_status_combo5.TabIndex = 4
+        '
+        'maineme_chi_edu_fs_age_label5
+        '
+        Me.maineme_chi_edu_fs_age_label5.AutoSize = True
+        Me.maineme_chi_edu_fs_age_label5.Location = New System.Drawing.Point(183, 8)
+        Me.maineme_chi_edu_fs_age_label5.Name = "maineme_chi_edu_fs_age_label5"
+        Me.maineme_chi_edu_fs_age_label5.Size = New System.Drawing.Size(40, 12)
+        Me.maineme_chi_edu_fs_age_label5.TabIndex = 5
+        '
+        'maineme_chi_edu_age_label5
+        '
+        Me.maineme_chi_edu_age_label5.AutoSize = True
+        Me.maineme_chi_edu_age_label5.Location = New System.Drawing.Point(147, 8)
+        Me.maineme_chi_edu_age_label5.Name = "maineme_chi_edu_age_label5"
+        Me.maineme_chi_edu_age_label5.Size = New System.Drawing.Size(30, 12)
+        Me.maineme_chi_edu_age_label5.TabIndex = 6
+        Me.maineme_chi_edu_age_label5.Text = "年齢"
+        '
+        'maineme_chi_edu_fsno_label5
+        '
+        Me.maineme_chi_edu_fsno_label5.AutoSize = True
+        Me.maineme_chi_edu_fsno_label5.Location = New System.Drawing.Point(5, 8)
+        Me.maineme_chi_edu_fsno_label5.Name = "maineme_chi_edu_fsno_label5"
+        Me.maineme_chi_edu_fsno_label5.Size = New System.Drawing.Size(40, 12)
+        Me.maineme_chi_edu_fsno_label5.TabIndex = 7
+        Me.maineme_chi_edu_fsno_label5.Text = "お子様"
+        '
+        'maineme_chi_edu_fsno_text5
+        '
+        Me.maineme_chi_edu_fsno_text5.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_5BindingSource, "child_edu_fs_no", True))
+        Me.maineme_chi_edu_fsno_text5.Location = New System.Drawing.Point(51, 8)
+        Me.maineme_chi_edu_fsno_text5.Name = "maineme_chi_edu_fsno_text5"
+        Me.maineme_chi_edu_fsno_text5.Size = New System.Drawing.Size(90, 12)
+        Me.maineme_chi_edu_fsno_text5.TabIndex = 8
+        '
+        'maineme_chi_edu_school_val_panel5
+        '
+        Me.maineme_chi_edu_school_val_panel5.Controls.Add(Me.maineme_chi_edu_mid_school_val5)
+        Me.maineme_chi_edu_school_val_panel5.Controls.Add(Me.maineme_chi_edu_kind_school_val5)
+        Me.maineme_chi_edu_school_val_panel5.Controls.Add(Me.maineme_chi_edu_colleges_val_label5)
+        Me.maineme_chi_edu_school_val_panel5.Controls.Add(Me.maineme_chi_edu_college_val_det_btn5)
+        Me.maineme_chi_edu_school_val_panel5.Controls.Add(Me.maineme_chi_edu_college_val_label5)
+        Me.maineme_chi_edu_school_val_panel5.Controls.Add(Me.maineme_chi_edu_high_val_det_btn5)
+        Me.maineme_chi_edu_school_val_panel5.Controls.Add(Me.maineme_chi_edu_high_val_label5)
+        Me.maineme_chi_edu_school_val_panel5.Controls.Add(Me.maineme_chi_edu_mid_val_det_btn5)
+        Me.maineme_chi_edu_school_val_panel5.Controls.Add(Me.maineme_chi_edu_mid_val_label5)
+        Me.maineme_chi_edu_school_val_panel5.Controls.Add(Me.maineme_chi_edu_ele_val_det_btn5)
+        Me.maineme_chi_edu_school_val_panel5.Controls.Add(Me.maineme_chi_edu_ele_val_label5)
+        Me.maineme_chi_edu_school_val_panel5.Controls.Add(Me.maineme_chi_edu_kind_val_det_btn5)
+        Me.maineme_chi_edu_school_val_panel5.Controls.Add(Me.maineme_chi_edu_kind_val_label5)
+        Me.maineme_chi_edu_school_val_panel5.Controls.Add(Me.maineme_chi_edu_school_val_label5)
+        Me.maineme_chi_edu_school_val_panel5.Controls.Add(Me.maineme_chi_edu_ele_school_val5)
+        Me.maineme_chi_edu_school_val_panel5.Controls.Add(Me.maineme_chi_edu_high_school_val5)
+        Me.maineme_chi_edu_school_val_panel5.Controls.Add(Me.maineme_chi_edu_college_school_val5)
+        Me.maineme_chi_edu_school_val_panel5.Controls.Add(Me.maineme_chi_edu_school_test_val_btn5)
+        Me.maineme_chi_edu_school_val_panel5.Location = New System.Drawing.Point(3, 74)
+        Me.maineme_chi_edu_school_val_panel5.Name = "maineme_chi_edu_school_val_panel5"
+        Me.maineme_chi_edu_school_val_panel5.Size = New System.Drawing.Size(845, 46)
+        Me.maineme_chi_edu_school_val_panel5.TabIndex = 9
+        '
+        'maineme_chi_edu_mid_school_val5
+        '
+        Me.maineme_chi_edu_mid_school_val5.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_5BindingSource, "mid_school_val", True))
+        Me.maineme_chi_edu_mid_school_val5.Location = New System.Drawing.Point(290, 19)
+        Me.maineme_chi_edu_mid_school_val5.Name = "maineme_chi_edu_mid_school_val5"
+        Me.maineme_chi_edu_mid_school_val5.Size = New System.Drawing.Size(58, 19)
+        Me.maineme_chi_edu_mid_school_val5.TabIndex = 0
+        '
+        'maineme_chi_edu_kind_school_val5
+        '
+        Me.maineme_chi_edu_kind_school_val5.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_5BindingSource, "kind_school_val", True))
+        Me.maineme_chi_edu_kind_school_val5.Location = New System.Drawing.Point(70, 19)
+        Me.maineme_chi_edu_kind_school_val5.Name = "maineme_chi_edu_kind_school_val5"
+        Me.maineme_chi_edu_kind_school_val5.Size = New System.Drawing.Size(58, 19)
+        Me.maineme_chi_edu_kind_school_val5.TabIndex = 1
+        '
+        'maineme_chi_edu_colleges_val_label5
+        '
+        Me.maineme_chi_edu_colleges_val_label5.AutoSize = True
+        Me.maineme_chi_edu_colleges_val_label5.Location = New System.Drawing.Point(620, 3)
+        Me.maineme_chi_edu_colleges_val_label5.Name = "maineme_chi_edu_colleges_val_label5"
+        Me.maineme_chi_edu_colleges_val_label5.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_colleges_val_label5.TabIndex = 2
+        Me.maineme_chi_edu_colleges_val_label5.Text = "大学等"
+        '
+        'maineme_chi_edu_college_val_det_btn5
+        '
+        Me.maineme_chi_edu_college_val_det_btn5.Location = New System.Drawing.Point(570, 18)
+        Me.maineme_chi_edu_college_val_det_btn5.Name = "maineme_chi_edu_college_val_det_btn5"
+        Me.maineme_chi_edu_college_val_det_btn5.Size = New System.Drawing.Size(40, 21)
+        Me.maineme_chi_edu_college_val_det_btn5.TabIndex = 3
+        Me.maineme_chi_edu_college_val_det_btn5.Text = "詳細"
+        Me.maineme_chi_edu_college_val_det_btn5.UseVisualStyleBackColor = True
+        '
+        'maineme_chi_edu_college_val_label5
+        '
+        Me.maineme_chi_edu_college_val_label5.AutoSize = True
+        Me.maineme_chi_edu_college_val_label5.Location = New System.Drawing.Point(510, 3)
+        Me.maineme_chi_edu_college_val_label5.Name = "maineme_chi_edu_college_val_label5"
+        Me.maineme_chi_edu_college_val_label5.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_college_val_label5.TabIndex = 4
+        Me.maineme_chi_edu_college_val_label5.Text = "大学"
+        '
+        'maineme_chi_edu_high_val_det_btn5
+        '
+        Me.maineme_chi_edu_high_val_det_btn5.Location = New System.Drawing.Point(460, 18)
+        Me.maineme_chi_edu_high_val_det_btn5.Name = "maineme_chi_edu_high_val_det_btn5"
+        Me.maineme_chi_edu_high_val_det_btn5.Size = New System.Drawing.Size(40, 21)
+        Me.maineme_chi_edu_high_val_det_btn5.TabIndex = 5
+        Me.maineme_chi_edu_high_val_det_btn5.Text = "詳細"
+        Me.maineme_chi_edu_high_val_det_btn5.UseVisualStyleBackColor = True
+        '
+        'maineme_chi_edu_high_val_label5
+        '
+        Me.maineme_chi_edu_high_val_label5.AutoSize = True
+        Me.maineme_chi_edu_high_val_label5.Location = New System.Drawing.Point(400, 3)
+        Me.maineme_chi_edu_high_val_label5.Name = "maineme_chi_edu_high_val_label5"
+        Me.maineme_chi_edu_high_val_label5.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_high_val_label5.TabIndex = 6
+        Me.maineme_chi_edu_high_val_label5.Text = "高校"
+        '
+        'maineme_chi_edu_mid_val_det_btn5
+        '
+        Me.maineme_chi_edu_mid_val_det_btn5.Location = New System.Drawing.Point(350, 18)
+        Me.maineme_chi_edu_mid_val_det_btn5.Name = "maineme_chi_edu_mid_val_det_btn5"
+        Me.maineme_chi_edu_mid_val_det_btn5.Size = New System.Drawing.Size(40, 21)
+        Me.maineme_chi_edu_mid_val_det_btn5.TabIndex = 7
+        Me.maineme_chi_edu_mid_val_det_btn5.Text = "詳細"
+        Me.maineme_chi_edu_mid_val_det_btn5.UseVisualStyleBackColor = True
+        '
+        'maineme_chi_edu_mid_val_label5
+        '
+        Me.maineme_chi_edu_mid_val_label5.AutoSize = True
+        Me.maineme_chi_edu_mid_val_label5.Location = New System.Drawing.Point(290, 3)
+        Me.maineme_chi_edu_mid_val_label5.Name = "maineme_chi_edu_mid_val_label5"
+        Me.maineme_chi_edu_mid_val_label5.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_mid_val_label5.TabIndex = 8
+        Me.maineme_chi_edu_mid_val_label5.Text = "中学校"
+        '
+        'maineme_chi_edu_ele_val_det_btn5
+        '
+        Me.maineme_chi_edu_ele_val_det_btn5.Location = New System.Drawing.Point(240, 18)
+        Me.maineme_chi_edu_ele_val_det_btn5.Name = "maineme_chi_edu_ele_val_det_btn5"
+        Me.maineme_chi_edu_ele_val_det_btn5.Size = New System.Drawing.Size(40, 21)
+        Me.maineme_chi_edu_ele_val_det_btn5.TabIndex = 9
+        Me.maineme_chi_edu_ele_val_det_btn5.Text = "詳細"
+        Me.maineme_chi_edu_ele_val_det_btn5.UseVisualStyleBackColor = True
+        '
+        'maineme_chi_edu_ele_val_label5
+        '
+        Me.maineme_chi_edu_ele_val_label5.AutoSize = True
+        Me.maineme_chi_edu_ele_val_label5.Location = New System.Drawing.Point(180, 3)
+        Me.maineme_chi_edu_ele_val_label5.Name = "maineme_chi_edu_ele_val_label5"
+        Me.maineme_chi_edu_ele_val_label5.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_ele_val_label5.TabIndex = 10
+        Me.maineme_chi_edu_ele_val_label5.Text = "小学校"
+        '
+        'maineme_chi_edu_kind_val_det_btn5
+        '
+        Me.maineme_chi_edu_kind_val_det_btn5.Location = New System.Drawing.Point(130, 18)
+        Me.maineme_chi_edu_kind_val_det_btn5.Name = "maineme_chi_edu_kind_val_det_btn5"
+        Me.maineme_chi_edu_kind_val_det_btn5.Size = New System.Drawing.Size(40, 21)
+        Me.maineme_chi_edu_kind_val_det_btn5.TabIndex = 11
+        Me.maineme_chi_edu_kind_val_det_btn5.Text = "詳細"
+        Me.maineme_chi_edu_kind_val_det_btn5.UseVisualStyleBackColor = True
+        '
+        'maineme_chi_edu_kind_val_label5
+        '
+        Me.maineme_chi_edu_kind_val_label5.AutoSize = True
+        Me.maineme_chi_edu_kind_val_label5.Location = New System.Drawing.Point(70, 3)
+        Me.maineme_chi_edu_kind_val_label5.Name = "maineme_chi_edu_kind_val_label5"
+        Me.maineme_chi_edu_kind_val_label5.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_kind_val_label5.TabIndex = 12
+        Me.maineme_chi_edu_kind_val_label5.Text = "幼稚園"
+        '
+        'maineme_chi_edu_school_val_label5
+        '
+        Me.maineme_chi_edu_school_val_label5.AutoSize = True
+        Me.maineme_chi_edu_school_val_label5.Location = New System.Drawing.Point(5, 24)
+        Me.maineme_chi_edu_school_val_label5.Name = "maineme_chi_edu_school_val_label5"
+        Me.maineme_chi_edu_school_val_label5.Size = New System.Drawing.Size(60, 12)
+        Me.maineme_chi_edu_school_val_label5.TabIndex = 13
+        Me.maineme_chi_edu_school_val_label5.Text = "教育費"
+        '
+        'maineme_chi_edu_ele_school_val5
+        '
+        Me.maineme_chi_edu_ele_school_val5.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_5BindingSource, "ele_school_val", True))
+        Me.maineme_chi_edu_ele_school_val5.Location = New System.Drawing.Point(180, 19)
+        Me.maineme_chi_edu_ele_school_val5.Name = "maineme_chi_edu_ele_school_val5"
+        Me.maineme_chi_edu_ele_school_val5.Size = New System.Drawing.Size(58, 19)
+        Me.maineme_chi_edu_ele_school_val5.TabIndex = 14
+        '
+        'maineme_chi_edu_high_school_val5
+        '
+        Me.maineme_chi_edu_high_school_val5.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_5BindingSource, "high_school_val", True))
+        Me.maineme_chi_edu_high_school_val5.Location = New System.Drawing.Point(400, 19)
+        Me.maineme_chi_edu_high_school_val5.Name = "maineme_chi_edu_high_school_val5"
+        Me.maineme_chi_edu_high_school_val5.Size = New System.Drawing.Size(58, 19)
+        Me.maineme_chi_edu_high_school_val5.TabIndex = 15
+        '
+        'maineme_chi_edu_college_school_val5
+        '
+        Me.maineme_chi_edu_college_school_val5.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_5BindingSource, "univ_school_val", True))
+        Me.maineme_chi_edu_college_school_val5.Location = New System.Drawing.Point(510, 19)
+        Me.maineme_chi_edu_college_school_val5.Name = "maineme_chi_edu_college_school_val5"
+        Me.maineme_chi_edu_college_school_val5.Size = New System.Drawing.Size(58, 19)
+        Me.maineme_chi_edu_college_school_val5.TabIndex = 16
+        '
+        'maineme_chi_edu_school_test_val_btn5
+        '
+        Me.maineme_chi_edu_school_test_val_btn5.Location = New System.Drawing.Point(620, 17)
+        Me.maineme_chi_edu_school_test_val_btn5.Name = "maineme_chi_edu_school_test_val_btn5"
+        Me.maineme_chi_edu_school_test_val_btn5.Size = New System.Drawing.Size(100, 23)
+        Me.maineme_chi_edu_school_test_val_btn5.TabIndex = 17
+        Me.maineme_chi_edu_school_test_val_btn5.Text = "教育費参考資料"
+        Me.maineme_chi_edu_school_test_val_btn5.UseVisualStyleBackColor = True
+        '
+        'maineme_chi_edu_school_type_panel5
+        '
+        Me.maineme_chi_edu_school_type_panel5.Controls.Add(Me.maineme_chi_edu_area_mno5)
+        Me.maineme_chi_edu_school_type_panel5.Controls.Add(Me.maineme_chi_edu_area_label5)
+        Me.maineme_chi_edu_school_type_panel5.Controls.Add(Me.maineme_chi_edu_study_mno5)
+        Me.maineme_chi_edu_school_type_panel5.Controls.Add(Me.maineme_chi_edu_colleges_label5)
+        Me.maineme_chi_edu_school_type_panel5.Controls.Add(Me.maineme_chi_edu_college_mno5)
+        Me.maineme_chi_edu_school_type_panel5.Controls.Add(Me.maineme_chi_edu_high_school_mno5)
+        Me.maineme_chi_edu_school_type_panel5.Controls.Add(Me.maineme_chi_edu_mid_school_mno5)
+        Me.maineme_chi_edu_school_type_panel5.Controls.Add(Me.maineme_chi_edu_ele_school_mno5)
+        Me.maineme_chi_edu_school_type_panel5.Controls.Add(Me.maineme_chi_edu_kind_school_mno5)
+        Me.maineme_chi_edu_school_type_panel5.Controls.Add(Me.maineme_chi_edu_school_type_label5)
+        Me.maineme_chi_edu_school_type_panel5.Controls.Add(Me.maineme_chi_edu_college_label5)
+        Me.maineme_chi_edu_school_type_panel5.Controls.Add(Me.maineme_chi_edu_high_school_label5)
+        Me.maineme_chi_edu_school_type_panel5.Controls.Add(Me.maineme_chi_edu_mid_school_label5)
+        Me.maineme_chi_edu_school_type_panel5.Controls.Add(Me.maineme_chi_edu_ele_school_label5)
+        Me.maineme_chi_edu_school_type_panel5.Controls.Add(Me.maineme_chi_edu_kind_school_label5)
+        Me.maineme_chi_edu_school_type_panel5.Location = New System.Drawing.Point(3, 26)
+        Me.maineme_chi_edu_school_type_panel5.Name = "maineme_chi_edu_school_type_panel5"
+        Me.maineme_chi_edu_school_type_panel5.Size = New System.Drawing.Size(947, 46)
+        Me.maineme_chi_edu_school_type_panel5.TabIndex = 10
+        '
+        'maineme_chi_edu_area_mno5
+        '
+        Me.maineme_chi_edu_area_mno5.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_5BindingSource, "area_mno", True))
+        Me.maineme_chi_edu_area_mno5.DataSource = Me.Areamst41BindingSource
+        Me.maineme_chi_edu_area_mno5.DisplayMember = "area_name"
+        Me.maineme_chi_edu_area_mno5.FormattingEnabled = True
+        Me.maineme_chi_edu_area_mno5.Location = New System.Drawing.Point(730, 19)
+        Me.maineme_chi_edu_area_mno5.Name = "maineme_chi_edu_area_mno5"
+        Me.maineme_chi_edu_area_mno5.Size = New System.Drawing.Size(100, 20)
+        Me.maineme_chi_edu_area_mno5.TabIndex = 0
+        Me.maineme_chi_edu_area_mno5.ValueMember = "area_name"
+        '
+        'maineme_chi_edu_area_label5
+        '
+        Me.maineme_chi_edu_area_label5.AutoSize = True
+        Me.maineme_chi_edu_area_label5.Location = New System.Drawing.Point(730, 3)
+        Me.maineme_chi_edu_area_label5.Name = "maineme_chi_edu_area_label5"
+        Me.maineme_chi_edu_area_label5.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_area_label5.TabIndex = 1
+        Me.maineme_chi_edu_area_label5.Text = "住まい"
+        '
+        'maineme_chi_edu_study_mno5
+        '
+        Me.maineme_chi_edu_study_mno5.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_5BindingSource, "study_mno", True))
+        Me.maineme_chi_edu_study_mno5.DataSource = Me.Studymst41BindingSource
+        Me.maineme_chi_edu_study_mno5.DisplayMember = "study_name"
+        Me.maineme_chi_edu_study_mno5.FormattingEnabled = True
+        Me.maineme_chi_edu_study_mno5.Location = New System.Drawing.Point(620, 19)
+        Me.maineme_chi_edu_study_mno5.Name = "maineme_chi_edu_study_mno5"
+        Me.maineme_chi_edu_study_mno5.Size = New System.Drawing.Size(100, 20)
+        Me.maineme_chi_edu_study_mno5.TabIndex = 2
+        Me.maineme_chi_edu_study_mno5.ValueMember = "study_name"
+        '
+        'maineme_chi_edu_colleges_label5
+        '
+        Me.maineme_chi_edu_colleges_label5.AutoSize = True
+        Me.maineme_chi_edu_colleges_label5.Location = New System.Drawing.Point(620, 3)
+        Me.maineme_chi_edu_colleges_label5.Name = "maineme_chi_edu_colleges_label5"
+        Me.maineme_chi_edu_colleges_label5.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_colleges_label5.TabIndex = 3
+        Me.maineme_chi_edu_colleges_label5.Text = "学部"
+        '
+        'maineme_chi_edu_college_mno5
+        '
+        Me.maineme_chi_edu_college_mno5.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_5BindingSource, "collenge_mno", True))
+        Me.maineme_chi_edu_college_mno5.DataSource = Me.Collengemst41BindingSource
+        Me.maineme_chi_edu_college_mno5.DisplayMember = "collenge_name"
+        Me.maineme_chi_edu_college_mno5.FormattingEnabled = True
+        Me.maineme_chi_edu_college_mno5.Location = New System.Drawing.Point(510, 19)
+        Me.maineme_chi_edu_college_mno5.Name = "maineme_chi_edu_college_mno5"
+        Me.maineme_chi_edu_college_mno5.Size = New System.Drawing.Size(100, 20)
+        Me.maineme_chi_edu_college_mno5.TabIndex = 4
+        Me.maineme_chi_edu_college_mno5.ValueMember = "collenge_name"
+        '
+        'maineme_chi_edu_high_school_mno5
+        '
+        Me.maineme_chi_edu_high_school_mno5.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_5BindingSource, "high_school_mno", True))
+        Me.maineme_chi_edu_high_school_mno5.DataSource = Me.Schoolmstme4BindingSource
+        Me.maineme_chi_edu_high_school_mno5.DisplayMember = "school_name"
+        Me.maineme_chi_edu_high_school_mno5.FormattingEnabled = True
+        Me.maineme_chi_edu_high_school_mno5.Location = New System.Drawing.Point(400, 19)
+        Me.maineme_chi_edu_high_school_mno5.Name = "maineme_chi_edu_high_school_mno5"
+        Me.maineme_chi_edu_high_school_mno5.Size = New System.Drawing.Size(100, 20)
+        Me.maineme_chi_edu_high_school_mno5.TabIndex = 5
+        Me.maineme_chi_edu_high_school_mno5.ValueMember = "school_name"
+        '
+        'maineme_chi_edu_mid_school_mno5
+        '
+        Me.maineme_chi_edu_mid_school_mno5.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_5BindingSource, "mid_school_mno", True))
+        Me.maineme_chi_edu_mid_school_mno5.DataSource = Me.Schoolmstme41BindingSource
+        Me.maineme_chi_edu_mid_school_mno5.DisplayMember = "school_name"
+        Me.maineme_chi_edu_mid_school_mno5.FormattingEnabled = True
+        Me.maineme_chi_edu_mid_school_mno5.Location = New System.Drawing.Point(290, 19)
+        Me.maineme_chi_edu_mid_school_mno5.Name = "maineme_chi_edu_mid_school_mno5"
+        Me.maineme_chi_edu_mid_school_mno5.Size = New System.Drawing.Size(100, 20)
+        Me.maineme_chi_edu_mid_school_mno5.TabIndex = 6
+        Me.maineme_chi_edu_mid_school_mno5.ValueMember = "school_name"
+        '
+        'maineme_chi_edu_ele_school_mno5
+        '
+        Me.maineme_chi_edu_ele_school_mno5.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_5BindingSource, "ele_school_mno", True))
+        Me.maineme_chi_edu_ele_school_mno5.DataSource = Me.Schoolmstme42BindingSource
+        Me.maineme_chi_edu_ele_school_mno5.DisplayMember = "school_name"
+        Me.maineme_chi_edu_ele_school_mno5.FormattingEnabled = True
+        Me.maineme_chi_edu_ele_school_mno5.Location = New System.Drawing.Point(180, 19)
+        Me.maineme_chi_edu_ele_school_mno5.Name = "maineme_chi_edu_ele_school_mno5"
+        Me.maineme_chi_edu_ele_school_mno5.Size = New System.Drawing.Size(100, 20)
+        Me.maineme_chi_edu_ele_school_mno5.TabIndex = 7
+        Me.maineme_chi_edu_ele_school_mno5.ValueMember = "school_name"
+        '
+        'maineme_chi_edu_kind_school_mno5
+        '
+        Me.maineme_chi_edu_kind_school_mno5.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_5BindingSource, "kind_school_mno", True))
+        Me.maineme_chi_edu_kind_school_mno5.DataSource = Me.Schoolmstme43BindingSource
+        Me.maineme_chi_edu_kind_school_mno5.DisplayMember = "school_name"
+        Me.maineme_chi_edu_kind_school_mno5.FormattingEnabled = True
+        Me.maineme_chi_edu_kind_school_mno5.Location = New System.Drawing.Point(70, 19)
+        Me.maineme_chi_edu_kind_school_mno5.Name = "maineme_chi_edu_kind_school_mno5"
+        Me.maineme_chi_edu_kind_school_mno5.Size = New System.Drawing.Size(100, 20)
+        Me.maineme_chi_edu_kind_school_mno5.TabIndex = 8
+        Me.maineme_chi_edu_kind_school_mno5.ValueMember = "school_name"
+        '
+        'maineme_chi_edu_school_type_label5
+        '
+        Me.maineme_chi_edu_school_type_label5.AutoSize = True
+        Me.maineme_chi_edu_school_type_label5.Location = New System.Drawing.Point(5, 24)
+        Me.maineme_chi_edu_school_type_label5.Name = "maineme_chi_edu_school_type_label5"
+        Me.maineme_chi_edu_school_type_label5.Size = New System.Drawing.Size(60, 12)
+        Me.maineme_chi_edu_school_type_label5.TabIndex = 9
+        Me.maineme_chi_edu_school_type_label5.Text = "学校種別"
+        '
+        'maineme_chi_edu_college_label5
+        '
+        Me.maineme_chi_edu_college_label5.AutoSize = True
+        Me.maineme_chi_edu_college_label5.Location = New System.Drawing.Point(510, 3)
+        Me.maineme_chi_edu_college_label5.Name = "maineme_chi_edu_college_label5"
+        Me.maineme_chi_edu_college_label5.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_college_label5.TabIndex = 10
+        Me.maineme_chi_edu_college_label5.Text = "大学"
+        '
+        'maineme_chi_edu_high_school_label5
+        '
+        Me.maineme_chi_edu_high_school_label5.AutoSize = True
+        Me.maineme_chi_edu_high_school_label5.Location = New System.Drawing.Point(400, 3)
+        Me.maineme_chi_edu_high_school_label5.Name = "maineme_chi_edu_high_school_label5"
+        Me.maineme_chi_edu_high_school_label5.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_high_school_label5.TabIndex = 11
+        Me.maineme_chi_edu_high_school_label5.Text = "高校"
+        '
+        'maineme_chi_edu_mid_school_label5
+        '
+        Me.maineme_chi_edu_mid_school_label5.AutoSize = True
+        Me.maineme_chi_edu_mid_school_label5.Location = New System.Drawing.Point(290, 3)
+        Me.maineme_chi_edu_mid_school_label5.Name = "maineme_chi_edu_mid_school_label5"
+        Me.maineme_chi_edu_mid_school_label5.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_mid_school_label5.TabIndex = 12
+        Me.maineme_chi_edu_mid_school_label5.Text = "中学校"
+        '
+        'maineme_chi_edu_ele_school_label5
+        '
+        Me.maineme_chi_edu_ele_school_label5.AutoSize = True
+        Me.maineme_chi_edu_ele_school_label5.Location = New System.Drawing.Point(180, 3)
+        Me.maineme_chi_edu_ele_school_label5.Name = "maineme_chi_edu_ele_school_label5"
+        Me.maineme_chi_edu_ele_school_label5.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_ele_school_label5.TabIndex = 13
+        Me.maineme_chi_edu_ele_school_label5.Text = "小学校"
+        '
+        'maineme_chi_edu_kind_school_label5
+        '
+        Me.maineme_chi_edu_kind_school_label5.AutoSize = True
+        Me.maineme_chi_edu_kind_school_label5.Location = New System.Drawing.Point(70, 3)
+        Me.maineme_chi_edu_kind_school_label5.Name = "maineme_chi_edu_kind_school_label5"
+        Me.maineme_chi_edu_kind_school_label5.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_kind_school_label5.TabIndex = 14
+        Me.maineme_chi_edu_kind_school_label5.Text = "幼稚園"
+        '
+        'maineme_chi_edu_all_val_panel5
+        '
+        Me.maineme_chi_edu_all_val_panel5.Controls.Add(Me.maineme_chi_edu_all_vals_label5)
+        Me.maineme_chi_edu_all_val_panel5.Controls.Add(Me.maineme_chi_edu_all_val_label5)
+        Me.maineme_chi_edu_all_val_panel5.Controls.Add(Me.maineme_chi_edu_all_upval_label5)
+        Me.maineme_chi_edu_all_val_panel5.Location = New System.Drawing.Point(851, 74)
+        Me.maineme_chi_edu_all_val_panel5.Name = "maineme_chi_edu_all_val_panel5"
+        Me.maineme_chi_edu_all_val_panel5.Size = New System.Drawing.Size(97, 46)
+        Me.maineme_chi_edu_all_val_panel5.TabIndex = 11
+        '
+        'maineme_chi_edu_all_vals_label5
+        '
+        Me.maineme_chi_edu_all_vals_label5.AutoSize = True
+        Me.maineme_chi_edu_all_vals_label5.Location = New System.Drawing.Point(3, 3)
+        Me.maineme_chi_edu_all_vals_label5.Name = "maineme_chi_edu_all_vals_label5"
+        Me.maineme_chi_edu_all_vals_label5.Size = New System.Drawing.Size(60, 12)
+        Me.maineme_chi_edu_all_vals_label5.TabIndex = 0
+        Me.maineme_chi_edu_all_vals_label5.Text = "合計金額"
+        '
+        'maineme_chi_edu_all_val_label5
+        '
+        Me.maineme_chi_edu_all_val_label5.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_5BindingSource, "all_val", True))
+        Me.maineme_chi_edu_all_val_label5.Location = New System.Drawing.Point(3, 17)
+        Me.maineme_chi_edu_all_val_label5.Name = "maineme_chi_edu_all_val_label5"
+        Me.maineme_chi_edu_all_val_label5.Size = New System.Drawing.Size(80, 12)
+        Me.maineme_chi_edu_all_val_label5.TabIndex = 1
+        '
+        'maineme_chi_edu_all_upval_label5
+        '
+        Me.maineme_chi_edu_all_upval_label5.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_5BindingSource, "upall_val", True))
+        Me.maineme_chi_edu_all_upval_label5.Location = New System.Drawing.Point(3, 30)
+        Me.maineme_chi_edu_all_upval_label5.Name = "maineme_chi_edu_all_upval_label5"
+        Me.maineme_chi_edu_all_upval_label5.Size = New System.Drawing.Size(80, 12)
+        Me.maineme_chi_edu_all_upval_label5.TabIndex = 2
+        '
+        'maineme_chi_edu6
+        '
+        Me.maineme_chi_edu6.Controls.Add(Me.maineme_chi_edu_grade_label6)
+        Me.maineme_chi_edu6.Controls.Add(Me.maineme_chi_edu_year_label6)
+        Me.maineme_chi_edu6.Controls.Add(Me.maineme_chi_edu_year_text6)
+        Me.maineme_chi_edu6.Controls.Add(Me.maineme_chi_edu_status_label6)
+        Me.maineme_chi_edu6.Controls.Add(Me.maineme_chi_edu_status_combo6)
+        Me.maineme_chi_edu6.Controls.Add(Me.maineme_chi_edu_fs_age_label6)
+        Me.maineme_chi_edu6.Controls.Add(Me.maineme_chi_edu_age_label6)
+        Me.maineme_chi_edu6.Controls.Add(Me.maineme_chi_edu_fsno_label6)
+        Me.maineme_chi_edu6.Controls.Add(Me.maineme_chi_edu_fsno_text6)
+        Me.maineme_chi_edu6.Controls.Add(Me.maineme_chi_edu_school_val_panel6)
+        Me.maineme_chi_edu6.Controls.Add(Me.maineme_chi_edu_school_type_panel6)
+        Me.maineme_chi_edu6.Controls.Add(Me.maineme_chi_edu_all_val_panel6)
+        Me.maineme_chi_edu6.Dock = System.Windows.Forms.DockStyle.Top
+        Me.maineme_chi_edu6.Location = New System.Drawing.Point(6, 678)
+        Me.maineme_chi_edu6.Name = "maineme_chi_edu6"
+        Me.maineme_chi_edu6.Size = New System.Drawing.Size(957, 124)
+        Me.maineme_chi_edu6.TabIndex = 7
+        '
+        'maineme_chi_edu_grade_label6
+        '
+        Me.maineme_chi_edu_grade_label6.AutoSize = True
+        Me.maineme_chi_edu_grade_label6.Location = New System.Drawing.Point(413, 8)
+        Me.maineme_chi_edu_grade_label6.Name = "maineme_chi_edu_grade_label6"
+        Me.maineme_chi_edu_grade_label6.Size = New System.Drawing.Size(30, 12)
+        Me.maineme_chi_edu_grade_label6.TabIndex = 0
+        Me.maineme_chi_edu_grade_label6.Text = "年生"
+        '
+        'maineme_chi_edu_year_label6
+        '
+        Me.maineme_chi_edu_year_label6.AutoSize = True
+        Me.maineme_chi_edu_year_label6.Location = New System.Drawing.Point(351, 8)
+        Me.maineme_chi_edu_year_label6.Name = "maineme_chi_edu_year_label6"
+        Me.maineme_chi_edu_year_label6.Size = New System.Drawing.Size(30, 12)
+        Me.maineme_chi_edu_year_label6.TabIndex = 1
+        Me.maineme_chi_edu_year_label6.Text = "学年"
+        '
+        'maineme_chi_edu_year_text6
+        '
+        Me.maineme_chi_edu_year_text6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_6BindingSource, "sch_status_grade", True))
+        Me.maineme_chi_edu_year_text6.Location = New System.Drawing.Point(387, 8)
+        Me.maineme_chi_edu_year_text6.Name = "maineme_chi_edu_year_text6"
+        Me.maineme_chi_edu_year_text6.Size = New System.Drawing.Size(20, 12)
+        Me.maineme_chi_edu_year_text6.TabIndex = 2
+        '
+        'maineme_chi_edu_status_label6
+        '
+        Me.maineme_chi_edu_status_label6.AutoSize = True
+        Me.maineme_chi_edu_status_label6.Location = New System.Drawing.Point(229, 8)
+        Me.maineme_chi_edu_status_label6.Name = "maineme_chi_edu_status_label6"
+        Me.maineme_chi_edu_status_label6.Size = New System.Drawing.Size(50, 12)
+        Me.maineme_chi_edu_status_label6.TabIndex = 3
+        Me.maineme_chi_edu_status_label6.Text = "就学状況"
+        '
+        'maineme_chi_edu_status_combo6
+        '
+        Me.maineme_chi_edu_status_combo6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_6BindingSource, "sch_status_mno", True))
+        Me.maineme_chi_edu_status_combo6.Location = New System.Drawing.Point(285, 8)
+        Me.maineme_chi_edu_status_combo6.Name = "maineme_chi_edu_status_combo6"
+        Me.maineme_chi_edu_status_combo6.Size = New System.Drawing.Size(60, 12)
+        Me.maineme_chi_edu_status_combo6.TabIndex = 4
+        '
+        'maineme_chi_edu_fs_age_label6
+        '
+        Me.maineme_chi_edu_fs_age_label6.AutoSize = True
+        Me.maineme_chi_edu_fs_age_label6.Location = New System.Drawing.Point(183, 8)
+        Me.maineme_chi_edu_fs_age_label6.Name = "maineme_chi_edu_fs_age_label6"
+        Me.maineme_chi_edu_fs_age_label6.Size = New System.Drawing.Size(40, 12)
+        Me.maineme_chi_edu_fs_age_label6.TabIndex = 5
+        '
+        'maineme_chi_edu_age_label6
+        '
+        Me.maineme_chi_edu_age_label6.AutoSize = True
+        Me.maineme_chi_edu_age_label6.Location = New System.Drawing.Point(147, 8)
+        Me.maineme_chi_edu_age_label6.Name = "maineme_chi_edu_age_label6"
+        Me.maineme_chi_edu_age_label6.Size = New System.Drawing.Size(30, 12)
+        Me.maineme_chi_edu_age_label6.TabIndex = 6
+        Me.maineme_chi_edu_age_label6.Text = "年齢"
+        '
+        'maineme_chi_edu_fsno_label6
+        '
+        Me.maineme_chi_edu_fsno_label6.AutoSize = True
+        Me.maineme_chi_edu_fsno_label6.Location = New System.Drawing.Point(5, 8)
+        Me.maineme_chi_edu_fsno_label6.Name = "maineme_chi_edu_fsno_label6"
+        Me.maineme_chi_edu_fsno_label6.Size = New System.Drawing.Size(40, 12)
+        Me.maineme_chi_edu_fsno_label6.TabIndex = 7
+        Me.maineme_chi_edu_fsno_label6.Text = "お子様"
+        '
+        'maineme_chi_edu_fsno_text6
+        '
+        Me.maineme_chi_edu_fsno_text6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_6BindingSource, "child_edu_fs_no", True))
+        Me.maineme_chi_edu_fsno_text6.Location = New System.Drawing.Point(51, 8)
+        Me.maineme_chi_edu_fsno_text6.Name = "maineme_chi_edu_fsno_text6"
+        Me.maineme_chi_edu_fsno_text6.Size = New System.Drawing.Size(90, 12)
+        Me.maineme_chi_edu_fsno_text6.TabIndex = 8
+        '
+        'maineme_chi_edu_school_val_panel6
+        '
+        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_mid_school_val6)
+        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_kind_school_val6)
+        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_colleges_val_label6)
+        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_college_val_det_btn6)
+        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_college_val_label6)
+        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_high_val_det_btn6)
+        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_high_val_label6)
+        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_mid_val_det_btn6)
+        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_mid_val_label6)
+        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_ele_val_det_btn6)
+        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_ele_val_label6)
+        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_kind_val_det_btn6)
+        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_kind_val_label6)
+        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_school_val_label6)
+        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_ele_school_val6)
+        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_high_school_val6)
+        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_college_school_val6)
+        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_school_test_val_btn6)
+        Me.maineme_chi_edu_school_val_panel6.Location = New System.Drawing.Point(3, 74)
+        Me.maineme_chi_edu_school_val_panel6.Name = "maineme_chi_edu_school_val_panel6"
+        Me.maineme_chi_edu_school_val_panel6.Size = New System.Drawing.Size(845, 46)
+        Me.maineme_chi_edu_school_val_panel6.TabIndex = 9
+        '
+        'maineme_chi_edu_mid_school_val6
+        '
+        Me.maineme_chi_edu_mid_school_val6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_6BindingSource, "mid_school_val", True))
+        Me.maineme_chi_edu_mid_school_val6.Location = New System.Drawing.Point(290, 19)
+        Me.maineme_chi_edu_mid_school_val6.Name = "maineme_chi_edu_mid_school_val6"
+        Me.maineme_chi_edu_mid_school_val6.Size = New System.Drawing.Size(58, 19)
+        Me.maineme_chi_edu_mid_school_val6.TabIndex = 0
+        '
+        'maineme_chi_edu_kind_school_val6
+        '
+        Me.maineme_chi_edu_kind_school_val6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_6BindingSource, "kind_school_val", True))
+        Me.maineme_chi_edu_kind_school_val6.Location = New System.Drawing.Point(70, 19)
+        Me.maineme_chi_edu_kind_school_val6.Name = "maineme_chi_edu_kind_school_val6"
+        Me.maineme_chi_edu_kind_school_val6.Size = New System.Drawing.Size(58, 19)
+        Me.maineme_chi_edu_kind_school_val6.TabIndex = 1
+        '
+        'maineme_chi_edu_colleges_val_label6
+        '
+        Me.maineme_chi_edu_colleges_val_label6.AutoSize = True
+        Me.maineme_chi_edu_colleges_val_label6.Location = New System.Drawing.Point(620, 3)
+        Me.maineme_chi_edu_colleges_val_label6.Name = "maineme_chi_edu_colleges_val_label6"
+        Me.maineme_chi_edu_colleges_val_label6.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_colleges_val_label6.TabIndex = 2
+        Me.maineme_chi_edu_colleges_val_label6.Text = "大学等"
+        '
+        'maineme_chi_edu_college_val_det_btn6
+        '
+        Me.maineme_chi_edu_college_val_det_btn6.Location = New System.Drawing.Point(570, 18)
+        Me.maineme_chi_edu_college_val_det_btn6.Name = "maineme_chi_edu_college_val_det_btn6"
+        Me.maineme_chi_edu_college_val_det_btn6.Size = New System.Drawing.Size(40, 21)
+        Me.maineme_chi_edu_college_val_det_btn6.TabIndex = 3
+        Me.maineme_chi_edu_college_val_det_btn6.Text = "詳細"
+        Me.maineme_chi_edu_college_val_det_btn6.UseVisualStyleBackColor = True
+        '
+        'maineme_chi_edu_college_val_label6
+        '
+        Me.maineme_chi_edu_college_val_label6.AutoSize = True
+        Me.maineme_chi_edu_college_val_label6.Location = New System.Drawing.Point(510, 3)
+        Me.maineme_chi_edu_college_val_label6.Name = "maineme_chi_edu_college_val_label6"
+        Me.maineme_chi_edu_college_val_label6.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_college_val_label6.TabIndex = 4
+        Me.maineme_chi_edu_college_val_label6.Text = "大学"
+        '
+        'maineme_chi_edu_high_val_det_btn6
+        '
+        Me.maineme_chi_edu_high_val_det_btn6.Location = New System.Drawing.Point(460, 18)
+        Me.maineme_chi_edu_high_val_det_btn6.Name = "maineme_chi_edu_high_val_det_btn6"
+        Me.maineme_chi_edu_high_val_det_btn6.Size = New System.Drawing.Size(40, 21)
+        Me.maineme_chi_edu_high_val_det_btn6.TabIndex = 5
+        Me.maineme_chi_edu_high_val_det_btn6.Text = "詳細"
+        Me.maineme_chi_edu_high_val_det_btn6.UseVisualStyleBackColor = True
+        '
+        'maineme_chi_edu_high_val_label6
+        '
+        Me.maineme_chi_edu_high_val_label6.AutoSize = True
+        Me.maineme_chi_edu_high_val_label6.Location = New System.Drawing.Point(400, 3)
+        Me.maineme_chi_edu_high_val_label6.Name = "maineme_chi_edu_high_val_label6"
+        Me.maineme_chi_edu_high_val_label6.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_high_val_label6.TabIndex = 6
+        Me.maineme_chi_edu_high_val_label6.Text = "高校"
+        '
+        'maineme_chi_edu_mid_val_det_btn6
+        '
+        Me.maineme_chi_edu_mid_val_det_btn6.Location = New System.Drawing.Point(350, 18)
+        Me.maineme_chi_edu_mid_val_det_btn6.Name = "maineme_chi_edu_mid_val_det_btn6"
+        Me.maineme_chi_edu_mid_val_det_btn6.Size = New System.Drawing.Size(40, 21)
+        Me.maineme_chi_edu_mid_val_det_btn6.TabIndex = 7
+        Me.maineme_chi_edu_mid_val_det_btn6.Text = "詳細"
+        Me.maineme_chi_edu_mid_val_det_btn6.UseVisualStyleBackColor = True
+        '
+        'maineme_chi_edu_mid_val_label6
+        '
+        Me.maineme_chi_edu_mid_val_label6.AutoSize = True
+        Me.maineme_chi_edu_mid_val_label6.Location = New System.Drawing.Point(290, 3)
+        Me.maineme_chi_edu_mid_val_label6.Name = "maineme_chi_edu_mid_val_label6"
+        Me.maineme_chi_edu_mid_val_label6.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_mid_val_label6.TabIndex = 8
+        Me.maineme_chi_edu_mid_val_label6.Text = "中学校"
+        '
+        'maineme_chi_edu_ele_val_det_btn6
+        '
+        Me.maineme_chi_edu_ele_val_det_btn6.Location = New System.Drawing.Point(240, 18)
+        Me.maineme_chi_edu_ele_val_det_btn6.Name = "maineme_chi_edu_ele_val_det_btn6"
+        Me.maineme_chi_edu_ele_val_det_btn6.Size = New System.Drawing.Size(40, 21)
+        Me.maineme_chi_edu_ele_val_det_btn6.TabIndex = 9
+        Me.maineme_chi_edu_ele_val_det_btn6.Text = "詳細"
+        Me.maineme_chi_edu_ele_val_det_btn6.UseVisualStyleBackColor = True
+        '
+        'maineme_chi_edu_ele_val_label6
+        '
+        Me.maineme_chi_edu_ele_val_label6.AutoSize = True
+        Me.maineme_chi_edu_ele_val_label6.Location = New System.Drawing.Point(180, 3)
+        Me.maineme_chi_edu_ele_val_label6.Name = "maineme_chi_edu_ele_val_label6"
+        Me.maineme_chi_edu_ele_val_label6.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_ele_val_label6.TabIndex = 10
+        Me.maineme_chi_edu_ele_val_label6.Text = "小学校"
+        '
+        'maineme_chi_edu_kind_val_det_btn6
+        '
+        Me.maineme_chi_edu_kind_val_det_btn6.Location = New System.Drawing.Point(130, 18)
+        Me.maineme_chi_edu_kind_val_det_btn6.Name = "maineme_chi_edu_kind_val_det_btn6"
+        Me.maineme_chi_edu_kind_val_det_btn6.Size = New System.Drawing.Size(40, 21)
+        Me.maineme_chi_edu_kind_val_det_btn6.TabIndex = 11
+        Me.maineme_chi_edu_kind_val_det_btn6.Text = "詳細"
+        Me.maineme_chi_edu_kind_val_det_btn6.UseVisualStyleBackColor = True
+        '
+        'maineme_chi_edu_kind_val_label6
+        '
+        Me.maineme_chi_edu_kind_val_label6.AutoSize = True
+        Me.maineme_chi_edu_kind_val_label6.Location = New System.Drawing.Point(70, 3)
+        Me.maineme_chi_edu_kind_val_label6.Name = "maineme_chi_edu_kind_val_label6"
+        Me.maineme_chi_edu_kind_val_label6.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_kind_val_label6.TabIndex = 12
+        Me.maineme_chi_edu_kind_val_label6.Text = "幼稚園"
+        '
+        'maineme_chi_edu_school_val_label6
+        '
+        Me.maineme_chi_edu_school_val_label6.AutoSize = True
+        Me.maineme_chi_edu_school_val_label6.Location = New System.Drawing.Point(5, 24)
+        Me.maineme_chi_edu_school_val_label6.Name = "maineme_chi_edu_school_val_label6"
+        Me.maineme_chi_edu_school_val_label6.Size = New System.Drawing.Size(60, 12)
+        Me.maineme_chi_edu_school_val_label6.TabIndex = 13
+        Me.maineme_chi_edu_school_val_label6.Text = "教育費"
+        '
+        'maineme_chi_edu_ele_school_val6
+        '
+        Me.maineme_chi_edu_ele_school_val6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_6BindingSource, "ele_school_val", True))
+        Me.maineme_chi_edu_ele_school_val6.Location = New System.Drawing.Point(180, 19)
+        Me.maineme_chi_edu_ele_school_val6.Name = "maineme_chi_edu_ele_school_val6"
+        Me.maineme_chi_edu_ele_school_val6.Size = New System.Drawing.Size(58, 19)
+        Me.maineme_chi_edu_ele_school_val6.TabIndex = 14
+        '
+        'maineme_chi_edu_high_school_val6
+        '
+        Me.maineme_chi_edu_high_school_val6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_6BindingSource, "high_school_val", True))
+        Me.maineme_chi_edu_high_school_val6.Location = New System.Drawing.Point(400, 19)
+        Me.maineme_chi_edu_high_school_val6.Name = "maineme_chi_edu_high_school_val6"
+        Me.maineme_chi_edu_high_school_val6.Size = New System.Drawing.Size(58, 19)
+        Me.maineme_chi_edu_high_school_val6.TabIndex = 15
+        '
+        'maineme_chi_edu_college_school_val6
+        '
+        Me.maineme_chi_edu_college_school_val6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_6BindingSource, "univ_school_val", True))
+        Me.maineme_chi_edu_college_school_val6.Location = New System.Drawing.Point(510, 19)
+        Me.maineme_chi_edu_college_school_val6.Name = "maineme_chi_edu_college_school_val6"
+        Me.maineme_chi_edu_college_school_val6.Size = New System.Drawing.Size(58, 19)
+        Me.maineme_chi_edu_college_school_val6.TabIndex = 16
+        '
+        'maineme_chi_edu_school_test_val_btn6
+        '
+        Me.maineme_chi_edu_school_test_val_btn6.Location = New System.Drawing.Point(620, 17)
+        Me.maineme_chi_edu_school_test_val_btn6.Name = "maineme_chi_edu_school_test_val_btn6"
+        Me.maineme_chi_edu_school_test_val_btn6.Size = New System.Drawing.Size(100, 23)
+        Me.maineme_chi_edu_school_test_val_btn6.TabIndex = 17
+        Me.maineme_chi_edu_school_test_val_btn6.Text = "教育費参考資料"
+        Me.maineme_chi_edu_school_test_val_btn6.UseVisualStyleBackColor = True
+        '
+        'maineme_chi_edu_school_type_panel6
+        '
+        Me.maineme_chi_edu_school_type_panel6.Controls.Add(Me.maineme_chi_edu_area_mno6)
+        Me.maineme_chi_edu_school_type_panel6.Controls.Add(Me.maineme_chi_edu_area_label6)
+        Me.maineme_chi_edu_school_type_panel6.Controls.Add(Me.maineme_chi_edu_study_mno6)
+        Me.maineme_chi_edu_school_type_panel6.Controls.Add(Me.maineme_chi_edu_colleges_label6)
+        Me.maineme_chi_edu_school_type_panel6.Controls.Add(Me.maineme_chi_edu_college_mno6)
+        Me.maineme_chi_edu_school_type_panel6.Controls.Add(Me.maineme_chi_edu_high_school_mno6)
+        Me.maineme_chi_edu_school_type_panel6.Controls.Add(Me.maineme_chi_edu_mid_school_mno6)
+        Me.maineme_chi_edu_school_type_panel6.Controls.Add(Me.maineme_chi_edu_ele_school_mno6)
+        Me.maineme_chi_edu_school_type_panel6.Controls.Add(Me.maineme_chi_edu_kind_school_mno6)
+        Me.maineme_chi_edu_school_type_panel6.Controls.Add(Me.maineme_chi_edu_school_type_label6)
+        Me.maineme_chi_edu_school_type_panel6.Controls.Add(Me.maineme_chi_edu_college_label6)
+        Me.maineme_chi_edu_school_type_panel6.Controls.Add(Me.maineme_chi_edu_high_school_label6)
+        Me.maineme_chi_edu_school_type_panel6.Controls.Add(Me.maineme_chi_edu_mid_school_label6)
+        Me.maineme_chi_edu_school_type_panel6.Controls.Add(Me.maineme_chi_edu_ele_school_label6)
+        Me.maineme_chi_edu_school_type_panel6.Controls.Add(Me.maineme_chi_edu_kind_school_label6)
+        Me.maineme_chi_edu_school_type_panel6.Location = New System.Drawing.Point(3, 26)
+        Me.maineme_chi_edu_school_type_panel6.Name = "maineme_chi_edu_school_type_panel6"
+        Me.maineme_chi_edu_school_type_panel6.Size = New System.Drawing.Size(947, 46)
+        Me.maineme_chi_edu_school_type_panel6.TabIndex = 10
+        '
+        'maineme_chi_edu_area_mno6
+        '
+        Me.maineme_chi_edu_area_mno6.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_6BindingSource, "area_mno", True))
+        Me.maineme_chi_edu_area_mno6.DataSource = Me.Areamst51BindingSource
+        Me.maineme_chi_edu_area_mno6.DisplayMember = "area_name"
+        Me.maineme_chi_edu_area_mno6.FormattingEnabled = True
+        Me.maineme_chi_edu_area_mno6.Location = New System.Drawing.Point(730, 19)
+        Me.maineme_chi_edu_area_mno6.Name = "maineme_chi_edu_area_mno6"
+        Me.maineme_chi_edu_area_mno6.Size = New System.Drawing.Size(100, 20)
+        Me.maineme_chi_edu_area_mno6.TabIndex = 0
+        Me.maineme_chi_edu_area_mno6.ValueMember = "area_name"
+        '
+        'maineme_chi_edu_area_label6
+        '
+        Me.maineme_chi_edu_area_label6.AutoSize = True
+        Me.maineme_chi_edu_area_label6.Location = New System.Drawing.Point(730, 3)
+        Me.maineme_chi_edu_area_label6.Name = "maineme_chi_edu_area_label6"
+        Me.maineme_chi_edu_area_label6.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_area_label6.TabIndex = 1
+        Me.maineme_chi_edu_area_label6.Text = "住まい"
+        '
+        'maineme_chi_edu_study_mno6
+        '
+        Me.maineme_chi_edu_study_mno6.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_6BindingSource, "study_mno", True))
+        Me.maineme_chi_edu_study_mno6.DataSource = Me.Studymst51BindingSource
+        Me.maineme_chi_edu_study_mno6.DisplayMember = "study_name"
+        Me.maineme_chi_edu_study_mno6.FormattingEnabled = True
+        Me.maineme_chi_edu_study_mno6.Location = New System.Drawing.Point(620, 19)
+        Me.maineme_chi_edu_study_mno6.Name = "maineme_chi_edu_study_mno6"
+        Me.maineme_chi_edu_study_mno6.Size = New System.Drawing.Size(100, 20)
+        Me.maineme_chi_edu_study_mno6.TabIndex = 2
+        Me.maineme_chi_edu_study_mno6.ValueMember = "study_name"
+        '
+        'maineme_chi_edu_colleges_label6
+        '
+        Me.maineme_chi_edu_colleges_label6.AutoSize = True
+        Me.maineme_chi_edu_colleges_label6.Location = New System.Drawing.Point(620, 3)
+        Me.maineme_chi_edu_colleges_label6.Name = "maineme_chi_edu_colleges_label6"
+        Me.maineme_chi_edu_colleges_label6.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_colleges_label6.TabIndex = 3
+        Me.maineme_chi_edu_colleges_label6.Text = "学部"
+        '
+        'maineme_chi_edu_college_mno6
+        '
+        Me.maineme_chi_edu_college_mno6.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_6BindingSource, "collenge_mno", True))
+        Me.maineme_chi_edu_college_mno6.DataSource = Me.Collengemst51BindingSource
+        Me.maineme_chi_edu_college_mno6.DisplayMember = "collenge_name"
+        Me.maineme_chi_edu_college_mno6.FormattingEnabled = True
+        Me.maineme_chi_edu_college_mno6.Location = New System.Drawing.Point(510, 19)
+        Me.maineme_chi_edu_college_mno6.Name = "maineme_chi_edu_college_mno6"
+        Me.maineme_chi_edu_college_mno6.Size = New System.Drawing.Size(100, 20)
+        Me.maineme_chi_edu_college_mno6.TabIndex = 4
+        Me.maineme_chi_edu_college_mno6.ValueMember = "collenge_name"
+        '
+        'maineme_chi_edu_high_school_mno6
+        '
+        Me.maineme_chi_edu_high_school_mno6.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_6BindingSource, "high_school_mno", True))
+        Me.maineme_chi_edu_high_school_mno6.DataSource = Me.Schoolmstme5BindingSource
+        Me.maineme_chi_edu_high_school_mno6.DisplayMember = "school_name"
+        Me.maineme_chi_edu_high_school_mno6.FormattingEnabled = True
+        Me.maineme_chi_edu_high_school_mno6.Location = New System.Drawing.Point(400, 19)
+        Me.maineme_chi_edu_high_school_mno6.Name = "maineme_chi_edu_high_school_mno6"
+        Me.maineme_chi_edu_high_school_mno6.Size = New System.Drawing.Size(100, 20)
+        Me.maineme_chi_edu_high_school_mno6.TabIndex = 5
+        Me.maineme_chi_edu_high_school_mno6.ValueMember = "school_name"
+        '
+        'maineme_chi_edu_mid_school_mno6
+        '
+        Me.maineme_chi_edu_mid_school_mno6.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_6BindingSource, "mid_school_mno", True))
+        Me.maineme_chi_edu_mid_school_mno6.DataSource = Me.Schoolmstme51BindingSource
+        Me.maineme_chi_edu_mid_school_mno6.DisplayMember = "school_name"
+        Me.maineme_chi_edu_mid_school_mno6.FormattingEnabled = True
+        Me.maineme_chi_edu_mid_school_mno6.Location = New System.Drawing.Point(290, 19)
+        Me.maineme_chi_edu_mid_school_mno6.Name = "maineme_chi_edu_mid_school_mno6"
+        Me.maineme_chi_edu_mid_school_mno6.Size = New System.Drawing.Size(100, 20)
+        Me.maineme_chi_edu_mid_school_mno6.TabIndex = 6
+        Me.maineme_chi_edu_mid_school_mno6.ValueMember = "school_name"
+        '
+        'maineme_chi_edu_ele_school_mno6
+        '
+        Me.maineme_chi_edu_ele_school_mno6.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_6BindingSource, "ele_school_mno", True))
+        Me.maineme_chi_edu_ele_school_mno6.DataSource = Me.Schoolmstme52BindingSource
+        Me.maineme_chi_edu_ele_school_mno6.DisplayMember = "school_name"
+        Me.maineme_chi_edu_ele_school_mno6.FormattingEnabled = True
+        Me.maineme_chi_edu_ele_school_mno6.Location = New System.Drawing.Point(180, 19)
+        Me.maineme_chi_edu_ele_school_mno6.Name = "maineme_chi_edu_ele_school_mno6"
+        Me.maineme_chi_edu_ele_school_mno6.Size = New System.Drawing.Size(100, 20)
+        Me.maineme_chi_edu_ele_school_mno6.TabIndex = 7
+        Me.maineme_chi_edu_ele_school_mno6.ValueMember = "school_name"
+        '
+        'maineme_chi_edu_kind_school_mno6
+        '
+        Me.maineme_chi_edu_kind_school_mno6.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_6BindingSource, "kind_school_mno", True))
+        Me.maineme_chi_edu_kind_school_mno6.DataSource = Me.Schoolmstme53BindingSource
+        Me.maineme_chi_edu_kind_school_mno6.DisplayMember = "school_name"
+        Me.maineme_chi_edu_kind_school_mno6.FormattingEnabled = True
+        Me.maineme_chi_edu_kind_school_mno6.Location = New System.Drawing.Point(70, 19)
+        Me.maineme_chi_edu_kind_school_mno6.Name = "maineme_chi_edu_kind_school_mno6"
+        Me.maineme_chi_edu_kind_school_mno6.Size = New System.Drawing.Size(100, 20)
+        Me.maineme_chi_edu_kind_school_mno6.TabIndex = 8
+        Me.maineme_chi_edu_kind_school_mno6.ValueMember = "school_name"
+        '
+        'maineme_chi_edu_school_type_label6
+        '
+        Me.maineme_chi_edu_school_type_label6.AutoSize = True
+        Me.maineme_chi_edu_school_type_label6.Location = New System.Drawing.Point(5, 24)
+        Me.maineme_chi_edu_school_type_label6.Name = "maineme_chi_edu_school_type_label6"
+        Me.maineme_chi_edu_school_type_label6.Size = New System.Drawing.Size(60, 12)
+        Me.maineme_chi_edu_school_type_label6.TabIndex = 9
+        Me.maineme_chi_edu_school_type_label6.Text = "学校種別"
+        '
+        'maineme_chi_edu_college_label6
+        '
+        Me.maineme_chi_edu_college_label6.AutoSize = True
+        Me.maineme_chi_edu_college_label6.Location = New System.Drawing.Point(510, 3)
+        Me.maineme_chi_edu_college_label6.Name = "maineme_chi_edu_college_label6"
+        Me.maineme_chi_edu_college_label6.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_college_label6.TabIndex = 10
+        Me.maineme_chi_edu_college_label6.Text = "大学"
+        '
+        'maineme_chi_edu_high_school_label6
+        '
+        Me.maineme_chi_edu_high_school_label6.AutoSize = True
+        Me.maineme_chi_edu_high_school_label6.Location = New System.Drawing.Point(400, 3)
+        Me.maineme_chi_edu_high_school_label6.Name = "maineme_chi_edu_high_school_label6"
+        Me.maineme_chi_edu_high_school_label6.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_high_school_label6.TabIndex = 11
+        Me.maineme_chi_edu_high_school_label6.Text = "高校"
+        '
+        'maineme_chi_edu_mid_school_label6
+        '
+        Me.maineme_chi_edu_mid_school_label6.AutoSize = True
+        Me.maineme_chi_edu_mid_school_label6.Location = New System.Drawing.Point(290, 3)
+        Me.maineme_chi_edu_mid_school_label6.Name = "maineme_chi_edu_mid_school_label6"
+        Me.maineme_chi_edu_mid_school_label6.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_mid_school_label6.TabIndex = 12
+        Me.maineme_chi_edu_mid_school_label6.Text = "中学校"
+        '
+        'maineme_chi_edu_ele_school_label6
+        '
+        Me.maineme_chi_edu_ele_school_label6.AutoSize = True
+        Me.maineme_chi_edu_ele_school_label6.Location = New System.Drawing.Point(180, 3)
+        Me.maineme_chi_edu_ele_school_label6.Name = "maineme_chi_edu_ele_school_label6"
+        Me.maineme_chi_edu_ele_school_label6.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_ele_school_label6.TabIndex = 13
+        Me.maineme_chi_edu_ele_school_label6.Text = "小学校"
+        '
+        'maineme_chi_edu_kind_school_label6
+        '
+        Me.maineme_chi_edu_kind_school_label6.AutoSize = True
+        Me.maineme_chi_edu_kind_school_label6.Location = New System.Drawing.Point(70, 3)
+        Me.maineme_chi_edu_kind_school_label6.Name = "maineme_chi_edu_kind_school_label6"
+        Me.maineme_chi_edu_kind_school_label6.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_kind_school_label6.TabIndex = 14
+        Me.maineme_chi_edu_kind_school_label6.Text = "幼稚園"
+        '
+        'maineme_chi_edu_all_val_panel6
+        '
+        Me.maineme_chi_edu_all_val_panel6.Controls.Add(Me.maineme_chi_edu_all_vals_label6)
+        Me.maineme_chi_edu_all_val_panel6.Controls.Add(Me.maineme_chi_edu_all_val_label6)
+        Me.maineme_chi_edu_all_val_panel6.Controls.Add(Me.maineme_chi_edu_all_upval_label6)
+        Me.maineme_chi_edu_all_val_panel6.Location = New System.Drawing.Point(851, 74)
+        Me.maineme_chi_edu_all_val_panel6.Name = "maineme_chi_edu_all_val_panel6"
+        Me.maineme_chi_edu_all_val_panel6.Size = New System.Drawing.Size(97, 46)
+        Me.maineme_chi_edu_all_val_panel6.TabIndex = 11
+        '
+        'maineme_chi_edu_all_vals_label6
+        '
+        Me.maineme_chi_edu_all_vals_label6.AutoSize = True
+        Me.maineme_chi_edu_all_vals_label6.Location = New System.Drawing.Point(3, 3)
+        Me.maineme_chi_edu_all_vals_label6.Name = "maineme_chi_edu_all_vals_label6"
+        Me.maineme_chi_edu_all_vals_label6.Size = New System.Drawing.Size(60, 12)
+        Me.maineme_chi_edu_all_vals_label6.TabIndex = 0
+        Me.maineme_chi_edu_all_vals_label6.Text = "合計金額"
+        '
+        'maineme_chi_edu_all_val_label6
+        '
+        Me.maineme_chi_edu_all_val_label6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_6BindingSource, "all_val", True))
+        Me.maineme_chi_edu_all_val_label6.Location = New System.Drawing.Point(3, 17)
+        Me.maineme_chi_edu_all_val_label6.Name = "maineme_chi_edu_all_val_label6"
+        Me.maineme_chi_edu_all_val_label6.Size = New System.Drawing.Size(80, 12)
+        Me.maineme_chi_edu_all_val_label6.TabIndex = 1
+        '
+        'maineme_chi_edu_all_upval_label6
+        '
+        Me.maineme_chi_edu_all_upval_label6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_6BindingSource, "upall_val", True))
+        Me.maineme_chi_edu_all_upval_label6.Location = New System.Drawing.Point(3, 30)
+        Me.maineme_chi_edu_all_upval_label6.Name = "maineme_chi_edu_all_upval_label6"
+        Me.maineme_chi_edu_all_upval_label6.Size = New System.Drawing.Size(80, 12)
+        Me.maineme_chi_edu_all_upval_label6.TabIndex = 2
+        '
+        'maineme_chi_edu7
+        '
+        Me.maineme_chi_edu7.Controls.Add(Me.maineme_chi_edu_grade_label7)
+        Me.maineme_chi_edu7.Controls.Add(Me.maineme_chi_edu_year_label7)
+        Me.maineme_chi_edu7.Controls.Add(Me.maineme_chi_edu_year_text7)
+        Me.maineme_chi_edu7.Controls.Add(Me.maineme_chi_edu_status_label7)
+        Me.maineme_chi_edu7.Controls.Add(Me.maineme_chi_edu_status_combo7)
+        Me.maineme_chi_edu7.Controls.Add(Me.maineme_chi_edu_fs_age_label7)
+        Me.maineme_chi_edu7.Controls.Add(Me.maineme_chi_edu_age_label7)
+        Me.maineme_chi_edu7.Controls.Add(Me.maineme_chi_edu_fsno_label7)
+        Me.maineme_chi_edu7.Controls.Add(Me.maineme_chi_edu_fsno_text7)
+        Me.maineme_chi_edu7.Controls.Add(Me.maineme_chi_edu_school_val_panel7)
+        Me.maineme_chi_edu7.Controls.Add(Me.maineme_chi_edu_school_type_panel7)
+        Me.maineme_chi_edu7.Controls.Add(Me.maineme_chi_edu_all_val_panel7)
+        Me.maineme_chi_edu7.Dock = System.Windows.Forms.DockStyle.Top
+        Me.maineme_chi_edu7.Location = New System.Drawing.Point(6, 806)
+        Me.maineme_chi_edu7.Name = "maineme_chi_edu7"
+        Me.maineme_chi_edu7.Size = New System.Drawing.Size(957, 124)
+        Me.maineme_chi_edu7.TabIndex = 8
+        '
+        'maineme_chi_edu_grade_label7
+        '
+        Me.maineme_chi_edu_grade_label7.AutoSize = True
+        Me.maineme_chi_edu_grade_label7.Location = New System.Drawing.Point(413, 8)
+        Me.maineme_chi_edu_grade_label7.Name = "maineme_chi_edu_grade_label7"
+        Me.maineme_chi_edu_grade_label7.Size = New System.Drawing.Size(30, 12)
+        Me.maineme_chi_edu_grade_label7.TabIndex = 0
+        Me.maineme_chi_edu_grade_label7.Text = "年生"
+        '
+        'maineme_chi_edu_year_label7
+        '
+        Me.maineme_chi_edu_year_label7.AutoSize = True
+        Me.maineme_chi_edu_year_label7.Location = New System.Drawing.Point(351, 8)
+        Me.maineme_chi_edu_year_label7.Name = "maineme_chi_edu_year_label7"
+        Me.maineme_chi_edu_year_label7.Size = New System.Drawing.Size(30, 12)
+        Me.maineme_chi_edu_year_label7.TabIndex = 1
+        Me.maineme_chi_edu_year_label7.Text = "学年"
+        '
+        'maineme_chi_edu_year_text7
+        '
+        Me.maineme_chi_edu_year_text7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_7BindingSource, "sch_status_grade", True))
+        Me.maineme_chi_edu_year_text7.Location = New System.Drawing.Point(387, 8)
+        Me.maineme_chi_edu_year_text7.Name = "maineme_chi_edu_year_text7"
+        Me.maineme_chi_edu_year_text7.Size = New System.Drawing.Size(20, 12)
+        Me.maineme_chi_edu_year_text7.TabIndex = 2
+        '
+        'maineme_chi_edu_status_label7
+        '
+        Me.maineme_chi_edu_status_label7.AutoSize = True
+        Me.maineme_chi_edu_status_label7.Location = New System.Drawing.Point(229, 8)
+        Me.maineme_chi_edu_status_label7.Name = "maineme_chi_edu_status_label7"
+        Me.maineme_chi_edu_status_label7.Size = New System.Drawing.Size(50, 12)
+        Me.maineme_chi_edu_status_label7.TabIndex = 3
+        Me.maineme_chi_edu_status_label7.Text = "就学状況"
+        '
+        'maineme_chi_edu_status_combo7
+        '
+        Me.maineme_chi_edu_status_combo7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_7BindingSource, "sch_status_mno", True))
+        Me.maineme_chi_edu_status_combo7.Location = New System.Drawing.Point(285, 8)
+        Me.maineme_chi_edu_status_combo7.Name = "maineme_chi_edu_status_combo7"
+        Me.maineme_chi_edu_status_combo7.Size = New System.Drawing.Size(60, 12)
+        Me.maineme_chi_edu_status_combo7.TabIndex = 4
+        '
+        'maineme_chi_edu_fs_age_label7
+        '
+        Me.maineme_chi_edu_fs_age_label7.AutoSize = True
+        Me.maineme_chi_edu_fs_age_label7.Location = New System.Drawing.Point(183, 8)
+        Me.maineme_chi_edu_fs_age_label7.Name = "maineme_chi_edu_fs_age_label7"
+        Me.maineme_chi_edu_fs_age_label7.Size = New System.Drawing.Size(40, 12)
+        Me.maineme_chi_edu_fs_age_label7.TabIndex = 5
+        '
+        'maineme_chi_edu_age_label7
+        '
+        Me.maineme_chi_edu_age_label7.AutoSize = True
+        Me.maineme_chi_edu_age_label7.Location = New System.Drawing.Point(147, 8)
+        Me.maineme_chi_edu_age_label7.Name = "maineme_chi_edu_age_label7"
+        Me.maineme_chi_edu_age_label7.Size = New System.Drawing.Size(30, 12)
+        Me.maineme_chi_edu_age_label7.TabIndex = 6
+        Me.maineme_chi_edu_age_label7.Text = "年齢"
+        '
+        'maineme_chi_edu_fsno_label7
+        '
+        Me.maineme_chi_edu_fsno_label7.AutoSize = True
+        Me.maineme_chi_edu_fsno_label7.Location = New System.Drawing.Point(5, 8)
+        Me.maineme_chi_edu_fsno_label7.Name = "maineme_chi_edu_fsno_label7"
+        Me.maineme_chi_edu_fsno_label7.Size = New System.Drawing.Size(40, 12)
+        Me.maineme_chi_edu_fsno_label7.TabIndex = 7
+        Me.maineme_chi_edu_fsno_label7.Text = "お子様"
+        '
+        'maineme_chi_edu_fsno_text7
+        '
+        Me.maineme_chi_edu_fsno_text7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_7BindingSource, "child_edu_fs_no", True))
+        Me.maineme_chi_edu_fsno_text7.Location = New System.Drawing.Point(51, 8)
+        Me.maineme_chi_edu_fsno_text7.Name = "maineme_chi_edu_fsno_text7"
+        Me.maineme_chi_edu_fsno_text7.Size = New System.Drawing.Size(90, 12)
+        Me.maineme_chi_edu_fsno_text7.TabIndex = 8
+        '
+        'maineme_chi_edu_school_val_panel7
+        '
+        Me.maineme_chi_edu_school_val_panel7.Controls.Add(Me.maineme_chi_edu_mid_school_val7)
+        Me.maineme_chi_edu_school_val_panel7.Controls.Add(Me.maineme_chi_edu_kind_school_val7)
+        Me.maineme_chi_edu_school_val_panel7.Controls.Add(Me.maineme_chi_edu_colleges_val_label7)
+        Me.maineme_chi_edu_school_val_panel7.Controls.Add(Me.maineme_chi_edu_college_val_det_btn7)
+        Me.maineme_chi_edu_school_val_panel7.Controls.Add(Me.maineme_chi_edu_college_val_label7)
+        Me.maineme_chi_edu_school_val_panel7.Controls.Add(Me.maineme_chi_edu_high_val_det_btn7)
+        Me.maineme_chi_edu_school_val_panel7.Controls.Add(Me.maineme_chi_edu_high_val_label7)
+        Me.maineme_chi_edu_school_val_panel7.Controls.Add(Me.maineme_chi_edu_mid_val_det_btn7)
+        Me.maineme_chi_edu_school_val_panel7.Controls.Add(Me.maineme_chi_edu_mid_val_label7)
+        Me.maineme_chi_edu_school_val_panel7.Controls.Add(Me.maineme_chi_edu_ele_val_det_btn7)
+        Me.maineme_chi_edu_school_val_panel7.Controls.Add(Me.maineme_chi_edu_ele_val_label7)
+        Me.maineme_chi_edu_school_val_panel7.Controls.Add(Me.maineme_chi_edu_kind_val_det_btn7)
+        Me.maineme_chi_edu_school_val_panel7.Controls.Add(Me.maineme_chi_edu_kind_val_label7)
+        Me.maineme_chi_edu_school_val_panel7.Controls.Add(Me.maineme_chi_edu_school_val_label7)
+        Me.maineme_chi_edu_school_val_panel7.Controls.Add(Me.maineme_chi_edu_ele_school_val7)
+        Me.maineme_chi_edu_school_val_panel7.Controls.Add(Me.maineme_chi_edu_high_school_val7)
+        Me.maineme_chi_edu_school_val_panel7.Controls.Add(Me.maineme_chi_edu_college_school_val7)
+        Me.maineme_chi_edu_school_val_panel7.Controls.Add(Me.maineme_chi_edu_school_test_val_btn7)
+        Me.maineme_chi_edu_school_val_panel7.Location = New System.Drawing.Point(3, 74)
+        Me.maineme_chi_edu_school_val_panel7.Name = "maineme_chi_edu_school_val_panel7"
+        Me.maineme_chi_edu_school_val_panel7.Size = New System.Drawing.Size(845, 46)
+        Me.maineme_chi_edu_school_val_panel7.TabIndex = 9
+        '
+        'maineme_chi_edu_mid_school_val7
+        '
+        Me.maineme_chi_edu_mid_school_val7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_7BindingSource, "mid_school_val", True))
+        Me.maineme_chi_edu_mid_school_val7.Location = New System.Drawing.Point(290, 19)
+        Me.maineme_chi_edu_mid_school_val7.Name = "maineme_chi_edu_mid_school_val7"
+        Me.maineme_chi_edu_mid_school_val7.Size = New System.Drawing.Size(58, 19)
+        Me.maineme_chi_edu_mid_school_val7.TabIndex = 0
+        '
+        'maineme_chi_edu_kind_school_val7
+        '
+        Me.maineme_chi_edu_kind_school_val7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_7BindingSource, "kind_school_val", True))
+        Me.maineme_chi_edu_kind_school_val7.Location = New System.Drawing.Point(70, 19)
+        Me.maineme_chi_edu_kind_school_val7.Name = "maineme_chi_edu_kind_school_val7"
+        Me.maineme_chi_edu_kind_school_val7.Size = New System.Drawing.Size(58, 19)
+        Me.maineme_chi_edu_kind_school_val7.TabIndex = 1
+        '
+        'maineme_chi_edu_colleges_val_label7
+        '
+        Me.maineme_chi_edu_colleges_val_label7.AutoSize = True
+        Me.maineme_chi_edu_colleges_val_label7.Location = New System.Drawing.Point(620, 3)
+        Me.maineme_chi_edu_colleges_val_label7.Name = "maineme_chi_edu_colleges_val_label7"
+        Me.maineme_chi_edu_colleges_val_label7.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_colleges_val_label7.TabIndex = 2
+        Me.maineme_chi_edu_colleges_val_label7.Text = "大学等"
+        '
+        'maineme_chi_edu_college_val_det_btn7
+        '
+        Me.maineme_chi_edu_college_val_det_btn7.Location = New System.Drawing.Point(570, 18)
+        Me.maineme_chi_edu_college_val_det_btn7.Name = "maineme_chi_edu_college_val_det_btn7"
+        Me.maineme_chi_edu_college_val_det_btn7.Size = New System.Drawing.Size(40, 21)
+        Me.maineme_chi_edu_college_val_det_btn7.TabIndex = 3
+        Me.maineme_chi_edu_college_val_det_btn7.Text = "詳細"
+        Me.maineme_chi_edu_college_val_det_btn7.UseVisualStyleBackColor = True
+        '
+        'maineme_chi_edu_college_val_label7
+        '
+        Me.maineme_chi_edu_college_val_label7.AutoSize = True
+        Me.maineme_chi_edu_college_val_label7.Location = New System.Drawing.Point(510, 3)
+        Me.maineme_chi_edu_college_val_label7.Name = "maineme_chi_edu_college_val_label7"
+        Me.maineme_chi_edu_college_val_label7.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_college_val_label7.TabIndex = 4
+        Me.maineme_chi_edu_college_val_label7.Text = "大学"
+        '
+        'maineme_chi_edu_high_val_det_btn7
+        '
+        Me.maineme_chi_edu_high_val_det_btn7.Location = New System.Drawing.Point(460, 18)
+        Me.maineme_chi_edu_high_val_det_btn7.Name = "maineme_chi_edu_high_val_det_btn7"
+        Me.maineme_chi_edu_high_val_det_btn7.Size = New System.Drawing.Size(40, 21)
+        Me.maineme_chi_edu_high_val_det_btn7.TabIndex = 5
+        Me.maineme_chi_edu_high_val_det_btn7.Text = "詳細"
+        Me.maineme_chi_edu_high_val_det_btn7.UseVisualStyleBackColor = True
+        '
+        'maineme_chi_edu_high_val_label7
+        '
+        Me.maineme_chi_edu_high_val_label7.AutoSize = True
+        Me.maineme_chi_edu_high_val_label7.Location = New System.Drawing.Point(400, 3)
+        Me.maineme_chi_edu_high_val_label7.Name = "maineme_chi_edu_high_val_label7"
+        Me.maineme_chi_edu_high_val_label7.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_high_val_label7.TabIndex = 6
+        Me.maineme_chi_edu_high_val_label7.Text = "高校"
+        '
+        'maineme_chi_edu_mid_val_det_btn7
+        '
+        Me.maineme_chi_edu_mid_val_det_btn7.Location = New System.Drawing.Point(350, 18)
+        Me.maineme_chi_edu_mid_val_det_btn7.Name = "maineme_chi_edu_mid_val_det_btn7"
+        Me.maineme_chi_edu_mid_val_det_btn7.Size = New System.Drawing.Size(40, 21)
+        Me.maineme_chi_edu_mid_val_det_btn7.TabIndex = 7
+        Me.maineme_chi_edu_mid_val_det_btn7.Text = "詳細"
+        Me.maineme_chi_edu_mid_val_det_btn7.UseVisualStyleBackColor = True
+        '
+        'maineme_chi_edu_mid_val_label7
+        '
+        Me.maineme_chi_edu_mid_val_label7.AutoSize = True
+        Me.maineme_chi_edu_mid_val_label7.Location = New System.Drawing.Point(290, 3)
+        Me.maineme_chi_edu_mid_val_label7.Name = "maineme_chi_edu_mid_val_label7"
+        Me.maineme_chi_edu_mid_val_label7.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_mid_val_label7.TabIndex = 8
+        Me.maineme_chi_edu_mid_val_label7.Text = "中学校"
+        '
+        'maineme_chi_edu_ele_val_det_btn7
+        '
+        Me.maineme_chi_edu_ele_val_det_btn7.Location = New System.Drawing.Point(240, 18)
+        Me.maineme_chi_edu_ele_val_det_btn7.Name = "maineme_chi_edu_ele_val_det_btn7"
+        Me.maineme_chi_edu_ele_val_det_btn7.Size = New System.Drawing.Size(40, 21)
+        Me.maineme_chi_edu_ele_val_det_btn7.TabIndex = 9
+        Me.maineme_chi_edu_ele_val_det_btn7.Text = "詳細"
+        Me.maineme_chi_edu_ele_val_det_btn7.UseVisualStyleBackColor = True
+        '
+        'maineme_chi_edu_ele_val_label7
+        '
+        Me.maineme_chi_edu_ele_val_label7.AutoSize = True
+        Me.maineme_chi_edu_ele_val_label7.Location = New System.Drawing.Point(180, 3)
+        Me.maineme_chi_edu_ele_val_label7.Name = "maineme_chi_edu_ele_val_label7"
+        Me.maineme_chi_edu_ele_val_label7.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_ele_val_label7.TabIndex = 10
+        Me.maineme_chi_edu_ele_val_label7.Text = "小学校"
+        '
+        'maineme_chi_edu_kind_val_det_btn7
+        '
+        Me.maineme_chi_edu_kind_val_det_btn7.Location = New System.Drawing.Point(130, 18)
+        Me.maineme_chi_edu_kind_val_det_btn7.Name = "maineme_chi_edu_kind_val_det_btn7"
+        Me.maineme_chi_edu_kind_val_det_btn7.Size = New System.Drawing.Size(40, 21)
+        Me.maineme_chi_edu_kind_val_det_btn7.TabIndex = 11
+        Me.maineme_chi_edu_kind_val_det_btn7.Text = "詳細"
+        Me.maineme_chi_edu_kind_val_det_btn7.UseVisualStyleBackColor = True
+        '
+        'maineme_chi_edu_kind_val_label7
+        '
+        Me.maineme_chi_edu_kind_val_label7.AutoSize = True
+        Me.maineme_chi_edu_kind_val_label7.Location = New System.Drawing.Point(70, 3)
+        Me.maineme_chi_edu_kind_val_label7.Name = "maineme_chi_edu_kind_val_label7"
+        Me.maineme_chi_edu_kind_val_label7.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_kind_val_label7.TabIndex = 12
+        Me.maineme_chi_edu_kind_val_label7.Text = "幼稚園"
+        '
+        'maineme_chi_edu_school_val_label7
+        '
+        Me.maineme_chi_edu_school_val_label7.AutoSize = True
+        Me.maineme_chi_edu_school_val_label7.Location = New System.Drawing.Point(5, 24)
+        Me.maineme_chi_edu_school_val_label7.Name = "maineme_chi_edu_school_val_label7"
+        Me.maineme_chi_edu_school_val_label7.Size = New System.Drawing.Size(60, 12)
+        Me.maineme_chi_edu_school_val_label7.TabIndex = 13
+        Me.maineme_chi_edu_school_val_label7.Text = "教育費"
+        '
+        'maineme_chi_edu_ele_school_val7
+        '
+        Me.maineme_chi_edu_ele_school_val7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_7BindingSource, "ele_school_val", True))
+        Me.maineme_chi_edu_ele_school_val7.Location = New System.Drawing.Point(180, 19)
+        Me.maineme_chi_edu_ele_school_val7.Name = "maineme_chi_edu_ele_school_val7"
+        Me.maineme_chi_edu_ele_school_val7.Size = New System.Drawing.Size(58, 19)
+        Me.maineme_chi_edu_ele_school_val7.TabIndex = 14
+        '
+        'maineme_chi_edu_high_school_val7
+        '
+        Me.maineme_chi_edu_high_school_val7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_7BindingSource, "high_school_val", True))
+        Me.maineme_chi_edu_high_school_val7.Location = New System.Drawing.Point(400, 19)
+        Me.maineme_chi_edu_high_school_val7.Name = "maineme_chi_edu_high_school_val7"
+        Me.maineme_chi_edu_high_school_val7.Size = New System.Drawing.Size(58, 19)
+        Me.maineme_chi_edu_high_school_val7.TabIndex = 15
+        '
+        'maineme_chi_edu_college_school_val7
+        '
+        Me.maineme_chi_edu_college_school_val7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_7BindingSource, "univ_school_val", True))
+        Me.maineme_chi_edu_college_school_val7.Location = New System.Drawing.Point(510, 19)
+        Me.maineme_chi_edu_college_school_val7.Name = "maineme_chi_edu_college_school_val7"
+        Me.maineme_chi_edu_college_school_val7.Size = New System.Drawing.Size(58, 19)
+        Me.maineme_chi_edu_college_school_val7.TabIndex = 16
+        '
+        'maineme_chi_edu_school_test_val_btn7
+        '
+        Me.maineme_chi_edu_school_test_val_btn7.Location = New System.Drawing.Point(620, 17)
+        Me.maineme_chi_edu_school_test_val_btn7.Name = "maineme_chi_edu_school_test_val_btn7"
+        Me.maineme_chi_edu_school_test_val_btn7.Size = New System.Drawing.Size(100, 23)
+        Me.maineme_chi_edu_school_test_val_btn7.TabIndex = 17
+        Me.maineme_chi_edu_school_test_val_btn7.Text = "教育費参考資料"
+        Me.maineme_chi_edu_school_test_val_btn7.UseVisualStyleBackColor = True
+        '
+        'maineme_chi_edu_school_type_panel7
+        '
+        Me.maineme_chi_edu_school_type_panel7.Controls.Add(Me.maineme_chi_edu_area_mno7)
+        Me.maineme_chi_edu_school_type_panel7.Controls.Add(Me.maineme_chi_edu_area_label7)
+        Me.maineme_chi_edu_school_type_panel7.Controls.Add(Me.maineme_chi_edu_study_mno7)
+        Me.maineme_chi_edu_school_type_panel7.Controls.Add(Me.maineme_chi_edu_colleges_label7)
+        Me.maineme_chi_edu_school_type_panel7.Controls.Add(Me.maineme_chi_edu_college_mno7)
+        Me.maineme_chi_edu_school_type_panel7.Controls.Add(Me.maineme_chi_edu_high_school_mno7)
+        Me.maineme_chi_edu_school_type_panel7.Controls.Add(Me.maineme_chi_edu_mid_school_mno7)
+        Me.maineme_chi_edu_school_type_panel7.Controls.Add(Me.maineme_chi_edu_ele_school_mno7)
+        Me.maineme_chi_edu_school_type_panel7.Controls.Add(Me.maineme_chi_edu_kind_school_mno7)
+        Me.maineme_chi_edu_school_type_panel7.Controls.Add(Me.maineme_chi_edu_school_type_label7)
+        Me.maineme_chi_edu_school_type_panel7.Controls.Add(Me.maineme_chi_edu_college_label7)
+        Me.maineme_chi_edu_school_type_panel7.Controls.Add(Me.maineme_chi_edu_high_school_label7)
+        Me.maineme_chi_edu_school_type_panel7.Controls.Add(Me.maineme_chi_edu_mid_school_label7)
+        Me.maineme_chi_edu_school_type_panel7.Controls.Add(Me.maineme_chi_edu_ele_school_label7)
+        Me.maineme_chi_edu_school_type_panel7.Controls.Add(Me.maineme_chi_edu_kind_school_label7)
+        Me.maineme_chi_edu_school_type_panel7.Location = New System.Drawing.Point(3, 26)
+        Me.maineme_chi_edu_school_type_panel7.Name = "maineme_chi_edu_school_type_panel7"
+        Me.maineme_chi_edu_school_type_panel7.Size = New System.Drawing.Size(947, 46)
+        Me.maineme_chi_edu_school_type_panel7.TabIndex = 10
+        '
+        'maineme_chi_edu_area_mno7
+        '
+        Me.maineme_chi_edu_area_mno7.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_7BindingSource, "area_mno", True))
+        Me.maineme_chi_edu_area_mno7.DataSource = Me.Areamst61BindingSource
+        Me.maineme_chi_edu_area_mno7.DisplayMember = "area_name"
+        Me.maineme_chi_edu_area_mno7.FormattingEnabled = True
+        Me.maineme_chi_edu_area_mno7.Location = New System.Drawing.Point(730, 19)
+        Me.maineme_chi_edu_area_mno7.Name = "maineme_chi_edu_area_mno7"
+        Me.maineme_chi_edu_area_mno7.Size = New System.Drawing.Size(100, 20)
+        Me.maineme_chi_edu_area_mno7.TabIndex = 0
+        Me.maineme_chi_edu_area_mno7.ValueMember = "area_name"
+        '
+        'maineme_chi_edu_area_label7
+        '
+        Me.maineme_chi_edu_area_label7.AutoSize = True
+        Me.maineme_chi_edu_area_label7.Location = New System.Drawing.Point(730, 3)
+        Me.maineme_chi_edu_area_label7.Name = "maineme_chi_edu_area_label7"
+        Me.maineme_chi_edu_area_label7.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_area_label7.TabIndex = 1
+        Me.maineme_chi_edu_area_label7.Text = "住まい"
+        '
+        'maineme_chi_edu_study_mno7
+        '
+        Me.maineme_chi_edu_study_mno7.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_7BindingSource, "study_mno", True))
+        Me.maineme_chi_edu_study_mno7.DataSource = Me.Studymst61BindingSource
+        Me.maineme_chi_edu_study_mno7.DisplayMember = "study_name"
+        Me.maineme_chi_edu_study_mno7.FormattingEnabled = True
+        Me.maineme_chi_edu_study_mno7.Location = New System.Drawing.Point(620, 19)
+        Me.maineme_chi_edu_study_mno7.Name = "maineme_chi_edu_study_mno7"
+        Me.maineme_chi_edu_study_mno7.Size = New System.Drawing.Size(100, 20)
+        Me.maineme_chi_edu_study_mno7.TabIndex = 2
+        Me.maineme_chi_edu_study_mno7.ValueMember = "study_name"
+        '
+        'maineme_chi_edu_colleges_label7
+        '
+        Me.maineme_chi_edu_colleges_label7.AutoSize = True
+        Me.maineme_chi_edu_colleges_label7.Location = New System.Drawing.Point(620, 3)
+        Me.maineme_chi_edu_colleges_label7.Name = "maineme_chi_edu_colleges_label7"
+        Me.maineme_chi_edu_colleges_label7.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_colleges_label7.TabIndex = 3
+        Me.maineme_chi_edu_colleges_label7.Text = "学部"
+        '
+        'maineme_chi_edu_college_mno7
+        '
+        Me.maineme_chi_edu_college_mno7.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_7BindingSource, "collenge_mno", True))
+        Me.maineme_chi_edu_college_mno7.DataSource = Me.Collengemst61BindingSource
+        Me.maineme_chi_edu_college_mno7.DisplayMember = "collenge_name"
+        Me.maineme_chi_edu_college_mno7.FormattingEnabled = True
+        Me.maineme_chi_edu_college_mno7.Location = New System.Drawing.Point(510, 19)
+        Me.maineme_chi_edu_college_mno7.Name = "maineme_chi_edu_college_mno7"
+        Me.maineme_chi_edu_college_mno7.Size = New System.Drawing.Size(100, 20)
+        Me.maineme_chi_edu_college_mno7.TabIndex = 4
+        Me.maineme_chi_edu_college_mno7.ValueMember = "collenge_name"
+        '
+        'maineme_chi_edu_high_school_mno7
+        '
+        Me.maineme_chi_edu_high_school_mno7.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_7BindingSource, "high_school_mno", True))
+        Me.maineme_chi_edu_high_school_mno7.DataSource = Me.Schoolmstme6BindingSource
+        Me.maineme_chi_edu_high_school_mno7.DisplayMember = "school_name"
+        Me.maineme_chi_edu_high_school_mno7.FormattingEnabled = True
+        Me.maineme_chi_edu_high_school_mno7.Location = New System.Drawing.Point(400, 19)
+        Me.maineme_chi_edu_high_school_mno7.Name = "maineme_chi_edu_high_school_mno7"
+        Me.maineme_chi_edu_high_school_mno7.Size = New System.Drawing.Size(100, 20)
+        Me.maineme_chi_edu_high_school_mno7.TabIndex = 5
+        Me.maineme_chi_edu_high_school_mno7.ValueMember = "school_name"
+        '
+        'maineme_chi_edu_mid_school_mno7
+        '
+        Me.maineme_chi_edu_mid_school_mno7.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_7BindingSource, "mid_school_mno", True))
+        Me.maineme_chi_edu_mid_school_mno7.DataSource = Me.Schoolmstme61BindingSource
+        Me.maineme_chi_edu_mid_school_mno7.DisplayMember = "school_name"
+        Me.maineme_chi_edu_mid_school_mno7.FormattingEnabled = True
+        Me.maineme_chi_edu_mid_school_mno7.Location = New System.Drawing.Point(290, 19)
+        Me.maineme_chi_edu_mid_school_mno7.Name = "maineme_chi_edu_mid_school_mno7"
+        Me.maineme_chi_edu_mid_school_mno7.Size = New System.Drawing.Size(100, 20)
+        Me.maineme_chi_edu_mid_school_mno7.TabIndex = 6
+        Me.maineme_chi_edu_mid_school_mno7.ValueMember = "school_name"
+        '
+        'maineme_chi_edu_ele_school_mno7
+        '
+        Me.maineme_chi_edu_ele_school_mno7.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_7BindingSource, "ele_school_mno", True))
+        Me.maineme_chi_edu_ele_school_mno7.DataSource = Me.Schoolmstme62BindingSource
+        Me.maineme_chi_edu_ele_school_mno7.DisplayMember = "school_name"
+        Me.maineme_chi_edu_ele_school_mno7.FormattingEnabled = True
+        Me.maineme_chi_edu_ele_school_mno7.Location = New System.Drawing.Point(180, 19)
+        Me.maineme_chi_edu_ele_school_mno7.Name = "maineme_chi_edu_ele_school_mno7"
+        Me.maineme_chi_edu_ele_school_mno7.Size = New System.Drawing.Size(100, 20)
+        Me.maineme_chi_edu_ele_school_mno7.TabIndex = 7
+        Me.maineme_chi_edu_ele_school_mno7.ValueMember = "school_name"
+        '
+        'maineme_chi_edu_kind_school_mno7
+        '
+        Me.maineme_chi_edu_kind_school_mno7.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_7BindingSource, "kind_school_mno", True))
+        Me.maineme_chi_edu_kind_school_mno7.DataSource = Me.Schoolmstme63BindingSource
+        Me.maineme_chi_edu_kind_school_mno7.DisplayMember = "school_name"
+        Me.maineme_chi_edu_kind_school_mno7.FormattingEnabled = True
+        Me.maineme_chi_edu_kind_school_mno7.Location = New System.Drawing.Point(70, 19)
+        Me.maineme_chi_edu_kind_school_mno7.Name = "maineme_chi_edu_kind_school_mno7"
+        Me.maineme_chi_edu_kind_school_mno7.Size = New System.Drawing.Size(100, 20)
+        Me.maineme_chi_edu_kind_school_mno7.TabIndex = 8
+        Me.maineme_chi_edu_kind_school_mno7.ValueMember = "school_name"
+        '
+        'maineme_chi_edu_school_type_label7
+        '
+        Me.maineme_chi_edu_school_type_label7.AutoSize = True
+        Me.maineme_chi_edu_school_type_label7.Location = New System.Drawing.Point(5, 24)
+        Me.maineme_chi_edu_school_type_label7.Name = "maineme_chi_edu_school_type_label7"
+        Me.maineme_chi_edu_school_type_label7.Size = New System.Drawing.Size(60, 12)
+        Me.maineme_chi_edu_school_type_label7.TabIndex = 9
+        Me.maineme_chi_edu_school_type_label7.Text = "学校種別"
+        '
+        'maineme_chi_edu_college_label7
+        '
+        Me.maineme_chi_edu_college_label7.AutoSize = True
+        Me.maineme_chi_edu_college_label7.Location = New System.Drawing.Point(510, 3)
+        Me.maineme_chi_edu_college_label7.Name = "maineme_chi_edu_college_label7"
+        Me.maineme_chi_edu_college_label7.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_college_label7.TabIndex = 10
+        Me.maineme_chi_edu_college_label7.Text = "大学"
+        '
+        'maineme_chi_edu_high_school_label7
+        '
+        Me.maineme_chi_edu_high_school_label7.AutoSize = True
+        Me.maineme_chi_edu_high_school_label7.Location = New System.Drawing.Point(400, 3)
+        Me.maineme_chi_edu_high_school_label7.Name = "maineme_chi_edu_high_school_label7"
+        Me.maineme_chi_edu_high_school_label7.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_high_school_label7.TabIndex = 11
+        Me.maineme_chi_edu_high_school_label7.Text = "高校"
+        '
+        'maineme_chi_edu_mid_school_label7
+        '
+        Me.maineme_chi_edu_mid_school_label7.AutoSize = True
+        Me.maineme_chi_edu_mid_school_label7.Location = New System.Drawing.Point(290, 3)
+        Me.maineme_chi_edu_mid_school_label7.Name = "maineme_chi_edu_mid_school_label7"
+        Me.maineme_chi_edu_mid_school_label7.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_mid_school_label7.TabIndex = 12
+        Me.maineme_chi_edu_mid_school_label7.Text = "中学校"
+        '
+        'maineme_chi_edu_ele_school_label7
+        '
+        Me.maineme_chi_edu_ele_school_label7.AutoSize = True
+        Me.maineme_chi_edu_ele_school_label7.Location = New System.Drawing.Point(180, 3)
+        Me.maineme_chi_edu_ele_school_label7.Name = "maineme_chi_edu_ele_school_label7"
+        Me.maineme_chi_edu_ele_school_label7.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_ele_school_label7.TabIndex = 13
+        Me.maineme_chi_edu_ele_school_label7.Text = "小学校"
+        '
+        'maineme_chi_edu_kind_school_label7
+        '
+        Me.maineme_chi_edu_kind_school_label7.AutoSize = True
+        Me.maineme_chi_edu_kind_school_label7.Location = New System.Drawing.Point(70, 3)
+        Me.maineme_chi_edu_kind_school_label7.Name = "maineme_chi_edu_kind_school_label7"
+        Me.maineme_chi_edu_kind_school_label7.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_kind_school_label7.TabIndex = 14
+        Me.maineme_chi_edu_kind_school_label7.Text = "幼稚園"
+        '
+        'maineme_chi_edu_all_val_panel7
+        '
+        Me.maineme_chi_edu_all_val_panel7.Controls.Add(Me.maineme_chi_edu_all_vals_label7)
+        Me.maineme_chi_edu_all_val_panel7.Controls.Add(Me.maineme_chi_edu_all_val_label7)
+        Me.maineme_chi_edu_all_val_panel7.Controls.Add(Me.maineme_chi_edu_all_upval_label7)
+        Me.maineme_chi_edu_all_val_panel7.Location = New System.Drawing.Point(851, 74)
+        Me.maineme_chi_edu_all_val_panel7.Name = "maineme_chi_edu_all_val_panel7"
+        Me.maineme_chi_edu_all_val_panel7.Size = New System.Drawing.Size(97, 46)
+        Me.maineme_chi_edu_all_val_panel7.TabIndex = 11
+        '
+        'maineme_chi_edu_all_vals_label7
+        '
+        Me.maineme_chi_edu_all_vals_label7.AutoSize = True
+        Me.maineme_chi_edu_all_vals_label7.Location = New System.Drawing.Point(3, 3)
+        Me.maineme_chi_edu_all_vals_label7.Name = "maineme_chi_edu_all_vals_label7"
+        Me.maineme_chi_edu_all_vals_label7.Size = New System.Drawing.Size(60, 12)
+        Me.maineme_chi_edu_all_vals_label7.TabIndex = 0
+        Me.maineme_chi_edu_all_vals_label7.Text = "合計金額"
+        '
+        'maineme_chi_edu_all_val_label7
+        '
+        Me.maineme_chi_edu_all_val_label7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_7BindingSource, "all_val", True))
+        Me.maineme_chi_edu_all_val_label7.Location = New System.Drawing.Point(3, 17)
+        Me.maineme_chi_edu_all_val_label7.Name = "maineme_chi_edu_all_val_label7"
+        Me.maineme_chi_edu_all_val_label7.Size = New System.Drawing.Size(80, 12)
+        Me.maineme_chi_edu_all_val_label7.TabIndex = 1
+        '
+        'maineme_chi_edu_all_upval_label7
+        '
+        Me.maineme_chi_edu_all_upval_label7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_7BindingSource, "upall_val", True))
+        Me.maineme_chi_edu_all_upval_label7.Location = New System.Drawing.Point(3, 30)
+        Me.maineme_chi_edu_all_upval_label7.Name = "maineme_chi_edu_all_upval_label7"
+        Me.maineme_chi_edu_all_upval_label7.Size = New System.Drawing.Size(80, 12)
+        Me.maineme_chi_edu_all_upval_label7.TabIndex = 2
+        '
+        'maineme_chi_edu8
+        '
+        Me.maineme_chi_edu8.Controls.Add(Me.maineme_chi_edu_grade_label8)
+        Me.maineme_chi_edu8.Controls.Add(Me.maineme_chi_edu_year_label8)
+        Me.maineme_chi_edu8.Controls.Add(Me.maineme_chi_edu_year_text8)
+        Me.maineme_chi_edu8.Controls.Add(Me.maineme_chi_edu_status_label8)
+        Me.maineme_chi_edu8.Controls.Add(Me.maineme_chi_edu_status_combo8)
+        Me.maineme_chi_edu8.Controls.Add(Me.maineme_chi_edu_fs_age_label8)
+        Me.maineme_chi_edu8.Controls.Add(Me.maineme_chi_edu_age_label8)
+        Me.maineme_chi_edu8.Controls.Add(Me.maineme_chi_edu_fsno_label8)
+        Me.maineme_chi_edu8.Controls.Add(Me.maineme_chi_edu_fsno_text8)
+        Me.maineme_chi_edu8.Controls.Add(Me.maineme_chi_edu_school_val_panel8)
+        Me.maineme_chi_edu8.Controls.Add(Me.maineme_chi_edu_school_type_panel8)
+        Me.maineme_chi_edu8.Controls.Add(Me.maineme_chi_edu_all_val_panel8)
+        Me.maineme_chi_edu8.Dock = System.Windows.Forms.DockStyle.Top
+        Me.maineme_chi_edu8.Location = New System.Drawing.Point(6, 934)
+        Me.maineme_chi_edu8.Name = "maineme_chi_edu8"
+        Me.maineme_chi_edu8.Size = New System.Drawing.Size(957, 124)
+        Me.maineme_chi_edu8.TabIndex = 9
+        '
+        'maineme_chi_edu_grade_label8
+        '
+        Me.maineme_chi_edu_grade_label8.AutoSize = True
+        Me.maineme_chi_edu_grade_label8.Location = New System.Drawing.Point(413, 8)
+        Me.maineme_chi_edu_grade_label8.Name = "maineme_chi_edu_grade_label8"
+        Me.maineme_chi_edu_grade_label8.Size = New System.Drawing.Size(30, 12)
+        Me.maineme_chi_edu_grade_label8.TabIndex = 0
+        Me.maineme_chi_edu_grade_label8.Text = "年生"
+        '
+        'maineme_chi_edu_year_label8
+        '
+        Me.maineme_chi_edu_year_label8.AutoSize = True
+        Me.maineme_chi_edu_year_label8.Location = New System.Drawing.Point(351, 8)
+        Me.maineme_chi_edu_year_label8.Name = "maineme_chi_edu_year_label8"
+        Me.maineme_chi_edu_year_label8.Size = New System.Drawing.Size(30, 12)
+        Me.maineme_chi_edu_year_label8.TabIndex = 1
+        Me.maineme_chi_edu_year_label8.Text = "学年"
+        '
+        'maineme_chi_edu_year_text8
+        '
+        Me.maineme_chi_edu_year_text8.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_8BindingSource, "sch_status_grade", True))
+        Me.maineme_chi_edu_year_text8.Location = New System.Drawing.Point(387, 8)
+        Me.maineme_chi_edu_year_text8.Name = "maineme_chi_edu_year_text8"
+        Me.maineme_chi_edu_year_text8.Size = New System.Drawing.Size(20, 12)
+        Me.maineme_chi_edu_year_text8.TabIndex = 2
+        '
+        'maineme_chi_edu_status_label8
+        '
+        Me.maineme_chi_edu_status_label8.AutoSize = True
+        Me.maineme_chi_edu_status_label8.Location = New System.Drawing.Point(229, 8)
+        Me.maineme_chi_edu_status_label8.Name = "maineme_chi_edu_status_label8"
+        Me.maineme_chi_edu_status_label8.Size = New System.Drawing.Size(50, 12)
+        Me.maineme_chi_edu_status_label8.TabIndex = 3
+        Me.maineme_chi_edu_status_label8.Text = "就学状況"
+        '
+        'maineme_chi_edu_status_combo8
+        '
+        Me.maineme_chi_edu_status_combo8.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_8BindingSource, "sch_status_mno", True))
+        Me.maineme_chi_edu_status_combo8.Location = New System.Drawing.Point(285, 8)
+        Me.maineme_chi_edu_status_combo8.Name = "maineme_chi_edu_status_combo8"
+        Me.maineme_chi_edu_status_combo8.Size = New System.Drawing.Size(60, 12)
+        Me.maineme_chi_edu_status_combo8.TabIndex = 4
+        '
+        'maineme_chi_edu_fs_age_label8
+        '
+        Me.maineme_chi_edu_fs_age_label8.AutoSize = True
+        Me.maineme_chi_edu_fs_age_label8.Location = New System.Drawing.Point(183, 8)
+        Me.maineme_chi_edu_fs_age_label8.Name = "maineme_chi_edu_fs_age_label8"
+        Me.maineme_chi_edu_fs_age_label8.Size = New System.Drawing.Size(40, 12)
+        Me.maineme_chi_edu_fs_age_label8.TabIndex = 5
+        '
+        'maineme_chi_edu_age_label8
+        '
+        Me.maineme_chi_edu_age_label8.AutoSize = True
+        Me.maineme_chi_edu_age_label8.Location = New System.Drawing.Point(147, 8)
+        Me.maineme_chi_edu_age_label8.Name = "maineme_chi_edu_age_label8"
+        Me.maineme_chi_edu_age_label8.Size = New System.Drawing.Size(30, 12)
+        Me.maineme_chi_edu_age_label8.TabIndex = 6
+        Me.maineme_chi_edu_age_label8.Text = "年齢"
+        '
+        'maineme_chi_edu_fsno_label8
+        '
+        Me.maineme_chi_edu_fsno_label8.AutoSize = True
+        Me.maineme_chi_edu_fsno_label8.Location = New System.Drawing.Point(5, 8)
+        Me.maineme_chi_edu_fsno_label8.Name = "maineme_chi_edu_fsno_label8"
+        Me.maineme_chi_edu_fsno_label8.Size = New System.Drawing.Size(40, 12)
+        Me.maineme_chi_edu_fsno_label8.TabIndex = 7
+        Me.maineme_chi_edu_fsno_label8.Text = "お子様"
+        '
+        'maineme_chi_edu_fsno_text8
+        '
+        Me.maineme_chi_edu_fsno_text8.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_8BindingSource, "child_edu_fs_no", True))
+        Me.maineme_chi_edu_fsno_text8.Location = New System.Drawing.Point(51, 8)
+        Me.maineme_chi_edu_fsno_text8.Name = "maineme_chi_edu_fsno_text8"
+        Me.maineme_chi_edu_fsno_text8.Size = New System.Drawing.Size(90, 12)
+        Me.maineme_chi_edu_fsno_text8.TabIndex = 8
+        '
+        'maineme_chi_edu_school_val_panel8
+        '
+        Me.maineme_chi_edu_school_val_panel8.Controls.Add(Me.maineme_chi_edu_college_school_val8)
+        Me.maineme_chi_edu_school_val_panel8.Controls.Add(Me.maineme_chi_edu_mid_school_val8)
+        Me.maineme_chi_edu_school_val_panel8.Controls.Add(Me.maineme_chi_edu_kind_school_val8)
+        Me.maineme_chi_edu_school_val_panel8.Controls.Add(Me.maineme_chi_edu_colleges_val_label8)
+        Me.maineme_chi_edu_school_val_panel8.Controls.Add(Me.maineme_chi_edu_college_val_det_btn8)
+        Me.maineme_chi_edu_school_val_panel8.Controls.Add(Me.maineme_chi_edu_college_val_label8)
+        Me.maineme_chi_edu_school_val_panel8.Controls.Add(Me.maineme_chi_edu_high_val_det_btn8)
+        Me.maineme_chi_edu_school_val_panel8.Controls.Add(Me.maineme_chi_edu_high_val_label8)
+        Me.maineme_chi_edu_school_val_panel8.Controls.Add(Me.maineme_chi_edu_mid_val_det_btn8)
+        Me.maineme_chi_edu_school_val_panel8.Controls.Add(Me.maineme_chi_edu_mid_val_label8)
+        Me.maineme_chi_edu_school_val_panel8.Controls.Add(Me.maineme_chi_edu_ele_val_det_btn8)
+        Me.maineme_chi_edu_school_val_panel8.Controls.Add(Me.maineme_chi_edu_ele_val_label8)
+        Me.maineme_chi_edu_school_val_panel8.Controls.Add(Me.maineme_chi_edu_kind_val_det_btn8)
+        Me.maineme_chi_edu_school_val_panel8.Controls.Add(Me.maineme_chi_edu_kind_val_label8)
+        Me.maineme_chi_edu_school_val_panel8.Controls.Add(Me.maineme_chi_edu_school_val_label8)
+        Me.maineme_chi_edu_school_val_panel8.Controls.Add(Me.maineme_chi_edu_ele_school_val8)
+        Me.maineme_chi_edu_school_val_panel8.Controls.Add(Me.maineme_chi_edu_high_school_val8)
+        Me.maineme_chi_edu_school_val_panel8.Controls.Add(Me.maineme_chi_edu_school_test_val_btn8)
+        Me.maineme_chi_edu_school_val_panel8.Location = New System.Drawing.Point(3, 74)
+        Me.maineme_chi_edu_school_val_panel8.Name = "maineme_chi_edu_school_val_panel8"
+        Me.maineme_chi_edu_school_val_panel8.Size = New System.Drawing.Size(845, 46)
+        Me.maineme_chi_edu_school_val_panel8.TabIndex = 9
+        '
+        'maineme_chi_edu_college_school_val8
+        '
+        Me.maineme_chi_edu_college_school_val8.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_8BindingSource, "univ_school_val", True))
+        Me.maineme_chi_edu_college_school_val8.Location = New System.Drawing.Point(510, 19)
+        Me.maineme_chi_edu_college_school_val8.Name = "maineme_chi_edu_college_school_val8"
+        Me.maineme_chi_edu_college_school_val8.Size = New System.Drawing.Size(58, 19)
+        Me.maineme_chi_edu_college_school_val8.TabIndex = 0
+        '
+        'maineme_chi_edu_mid_school_val8
+        '
+        Me.maineme_chi_edu_mid_school_val8.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_8BindingSource, "mid_school_val", True))
+        Me.maineme_chi_edu_mid_school_val8.Location = New System.Drawing.Point(290, 19)
+        Me.maineme_chi_edu_mid_school_val8.Name = "maineme_chi_edu_mid_school_val8"
+        Me.maineme_chi_edu_mid_school_val8.Size = New System.Drawing.Size(58, 19)
+        Me.maineme_chi_edu_mid_school_val8.TabIndex = 1
+        '
+        'maineme_chi_edu_kind_school_val8
+        '
+        Me.maineme_chi_edu_kind_school_val8.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_8BindingSource, "kind_school_val", True))
+        Me.maineme_chi_edu_kind_school_val8.Location = New System.Drawing.Point(70, 19)
+        Me.maineme_chi_edu_kind_school_val8.Name = "maineme_chi_edu_kind_school_val8"
+        Me.maineme_chi_edu_kind_school_val8.Size = New System.Drawing.Size(58, 19)
+        Me.maineme_chi_edu_kind_school_val8.TabIndex = 2
+        '
+        'maineme_chi_edu_colleges_val_label8
+        '
+        Me.maineme_chi_edu_colleges_val_label8.AutoSize = True
+        Me.maineme_chi_edu_colleges_val_label8.Location = New System.Drawing.Point(620, 3)
+        Me.maineme_chi_edu_colleges_val_label8.Name = "maineme_chi_edu_colleges_val_label8"
+        Me.maineme_chi_edu_colleges_val_label8.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_colleges_val_label8.TabIndex = 3
+        Me.maineme_chi_edu_colleges_val_label8.Text = "大学等"
+        '
+        'maineme_chi_edu_college_val_det_btn8
+        '
+        Me.maineme_chi_edu_college_val_det_btn8.Location = New System.Drawing.Point(570, 18)
+        Me.maineme_chi_edu_college_val_det_btn8.Name = "maineme_chi_edu_college_val_det_btn8"
+        Me.maineme_chi_edu_college_val_det_btn8.Size = New System.Drawing.Size(40, 21)
+        Me.maineme_chi_edu_college_val_det_btn8.TabIndex = 4
+        Me.maineme_chi_edu_college_val_det_btn8.Text = "詳細"
+        Me.maineme_chi_edu_college_val_det_btn8.UseVisualStyleBackColor = True
+        '
+        'maineme_chi_edu_college_val_label8
+        '
+        Me.maineme_chi_edu_college_val_label8.AutoSize = True
+        Me.maineme_chi_edu_college_val_label8.Location = New System.Drawing.Point(510, 3)
+        Me.maineme_chi_edu_college_val_label8.Name = "maineme_chi_edu_college_val_label8"
+        Me.maineme_chi_edu_college_val_label8.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_college_val_label8.TabIndex = 5
+        Me.maineme_chi_edu_college_val_label8.Text = "大学"
+        '
+        'maineme_chi_edu_high_val_det_btn8
+        '
+        Me.maineme_chi_edu_high_val_det_btn8.Location = New System.Drawing.Point(460, 18)
+        Me.maineme_chi_edu_high_val_det_btn8.Name = "maineme_chi_edu_high_val_det_btn8"
+        Me.maineme_chi_edu_high_val_det_btn8.Size = New System.Drawing.Size(40, 21)
+        Me.maineme_chi_edu_high_val_det_btn8.TabIndex = 6
+        Me.maineme_chi_edu_high_val_det_btn8.Text = "詳細"
+        Me.maineme_chi_edu_high_val_det_btn8.UseVisualStyleBackColor = True
+        '
+        'maineme_chi_edu_high_val_label8
+        '
+        Me.maineme_chi_edu_high_val_label8.AutoSize = True
+        Me.maineme_chi_edu_high_val_label8.Location = New System.Drawing.Point(400, 3)
+        Me.maineme_chi_edu_high_val_label8.Name = "maineme_chi_edu_high_val_label8"
+        Me.maineme_chi_edu_high_val_label8.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_high_val_label8.TabIndex = 7
+        Me.maineme_chi_edu_high_val_label8.Text = "高校"
+        '
+        'maineme_chi_edu_mid_val_det_btn8
+        '
+        Me.maineme_chi_edu_mid_val_det_btn8.Location = New System.Drawing.Point(350, 18)
+        Me.maineme_chi_edu_mid_val_det_btn8.Name = "maineme_chi_edu_mid_val_det_btn8"
+        Me.maineme_chi_edu_mid_val_det_btn8.Size = New System.Drawing.Size(40, 21)
+        Me.maineme_chi_edu_mid_val_det_btn8.TabIndex = 8
+        Me.maineme_chi_edu_mid_val_det_btn8.Text = "詳細"
+        Me.maineme_chi_edu_mid_val_det_btn8.UseVisualStyleBackColor = True
+        '
+        'maineme_chi_edu_mid_val_label8
+        '
+        Me.maineme_chi_edu_mid_val_label8.AutoSize = True
+        Me.maineme_chi_edu_mid_val_label8.Location = New System.Drawing.Point(290, 3)
+        Me.maineme_chi_edu_mid_val_label8.Name = "maineme_chi_edu_mid_val_label8"
+        Me.maineme_chi_edu_mid_val_label8.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_mid_val_label8.TabIndex = 9
+        Me.maineme_chi_edu_mid_val_label8.Text = "中学校"
+        '
+        'maineme_chi_edu_ele_val_det_btn8
+        '
+        Me.maineme_chi_edu_ele_val_det_btn8.Location = New System.Drawing.Point(240, 18)
+        Me.maineme_chi_edu_ele_val_det_btn8.Name = "maineme_chi_edu_ele_val_det_btn8"
+        Me.maineme_chi_edu_ele_val_det_btn8.Size = New System.Drawing.Size(40, 21)
+        Me.maineme_chi_edu_ele_val_det_btn8.TabIndex = 10
+        Me.maineme_chi_edu_ele_val_det_btn8.Text = "詳細"
+        Me.maineme_chi_edu_ele_val_det_btn8.UseVisualStyleBackColor = True
+        '
+        'maineme_chi_edu_ele_val_label8
+        '
+        Me.maineme_chi_edu_ele_val_label8.AutoSize = True
+        Me.maineme_chi_edu_ele_val_label8.Location = New System.Drawing.Point(180, 3)
+        Me.maineme_chi_edu_ele_val_label8.Name = "maineme_chi_edu_ele_val_label8"
+        Me.maineme_chi_edu_ele_val_label8.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_ele_val_label8.TabIndex = 11
+        Me.maineme_chi_edu_ele_val_label8.Text = "小学校"
+        '
+        'maineme_chi_edu_kind_val_det_btn8
+        '
+        Me.maineme_chi_edu_kind_val_det_btn8.Location = New System.Drawing.Point(130, 18)
+        Me.maineme_chi_edu_kind_val_det_btn8.Name = "maineme_chi_edu_kind_val_det_btn8"
+        Me.maineme_chi_edu_kind_val_det_btn8.Size = New System.Drawing.Size(40, 21)
+        Me.maineme_chi_edu_kind_val_det_btn8.TabIndex = 12
+        Me.maineme_chi_edu_kind_val_det_btn8.Text = "詳細"
+        Me.maineme_chi_edu_kind_val_det_btn8.UseVisualStyleBackColor = True
+        '
+        'maineme_chi_edu_kind_val_label8
+        '
+        Me.maineme_chi_edu_kind_val_label8.AutoSize = True
+        Me.maineme_chi_edu_kind_val_label8.Location = New System.Drawing.Point(70, 3)
+        Me.maineme_chi_edu_kind_val_label8.Name = "maineme_chi_edu_kind_val_label8"
+        Me.maineme_chi_edu_kind_val_label8.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_kind_val_label8.TabIndex = 13
+        Me.maineme_chi_edu_kind_val_label8.Text = "幼稚園"
+        '
+        'maineme_chi_edu_school_val_label8
+        '
+        Me.maineme_chi_edu_school_val_label8.AutoSize = True
+        Me.maineme_chi_edu_school_val_label8.Location = New System.Drawing.Point(5, 24)
+        Me.maineme_chi_edu_school_val_label8.Name = "maineme_chi_edu_school_val_label8"
+        Me.maineme_chi_edu_school_val_label8.Size = New System.Drawing.Size(60, 12)
+        Me.maineme_chi_edu_school_val_label8.TabIndex = 14
+        Me.maineme_chi_edu_school_val_label8.Text = "教育費"
+        '
+        'maineme_chi_edu_ele_school_val8
+        '
+        Me.maineme_chi_edu_ele_school_val8.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_8BindingSource, "ele_school_val", True))
+        Me.maineme_chi_edu_ele_school_val8.Location = New System.Drawing.Point(180, 19)
+        Me.maineme_chi_edu_ele_school_val8.Name = "maineme_chi_edu_ele_school_val8"
+        Me.maineme_chi_edu_ele_school_val8.Size = New System.Drawing.Size(58, 19)
+        Me.maineme_chi_edu_ele_school_val8.TabIndex = 15
+        '
+        'maineme_chi_edu_high_school_val8
+        '
+        Me.maineme_chi_edu_high_school_val8.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_8BindingSource, "high_school_val", True))
+        Me.maineme_chi_edu_high_school_val8.Location = New System.Drawing.Point(400, 19)
+        Me.maineme_chi_edu_high_school_val8.Name = "maineme_chi_edu_high_school_val8"
+        Me.maineme_chi_edu_high_school_val8.Size = New System.Drawing.Size(58, 19)
+        Me.maineme_chi_edu_high_school_val8.TabIndex = 16
+        '
+        'maineme_chi_edu_school_test_val_btn8
+        '
+        Me.maineme_chi_edu_school_test_val_btn8.Location = New System.Drawing.Point(620, 17)
+        Me.maineme_chi_edu_school_test_val_btn8.Name = "maineme_chi_edu_school_test_val_btn8"
+        Me.maineme_chi_edu_school_test_val_btn8.Size = New System.Drawing.Size(100, 23)
+        Me.maineme_chi_edu_school_test_val_btn8.TabIndex = 17
+        Me.maineme_chi_edu_school_test_val_btn8.Text = "教育費参考資料"
+        Me.maineme_chi_edu_school_test_val_btn8.UseVisualStyleBackColor = True
+        '
+        'maineme_chi_edu_school_type_panel8
+        '
+        Me.maineme_chi_edu_school_type_panel8.Controls.Add(Me.maineme_chi_edu_area_mno8)
+        Me.maineme_chi_edu_school_type_panel8.Controls.Add(Me.maineme_chi_edu_area_label8)
+        Me.maineme_chi_edu_school_type_panel8.Controls.Add(Me.maineme_chi_edu_study_mno8)
+        Me.maineme_chi_edu_school_type_panel8.Controls.Add(Me.maineme_chi_edu_colleges_label8)
+        Me.maineme_chi_edu_school_type_panel8.Controls.Add(Me.maineme_chi_edu_college_mno8)
+        Me.maineme_chi_edu_school_type_panel8.Controls.Add(Me.maineme_chi_edu_high_school_mno8)
+        Me.maineme_chi_edu_school_type_panel8.Controls.Add(Me.maineme_chi_edu_mid_school_mno8)
+        Me.maineme_chi_edu_school_type_panel8.Controls.Add(Me.maineme_chi_edu_ele_school_mno8)
+        Me.maineme_chi_edu_school_type_panel8.Controls.Add(Me.maineme_chi_edu_kind_school_mno8)
+        Me.maineme_chi_edu_school_type_panel8.Controls.Add(Me.maineme_chi_edu_school_type_label8)
+        Me.maineme_chi_edu_school_type_panel8.Controls.Add(Me.maineme_chi_edu_college_label8)
+        Me.maineme_chi_edu_school_type_panel8.Controls.Add(Me.maineme_chi_edu_high_school_label8)
+        Me.maineme_chi_edu_school_type_panel8.Controls.Add(Me.maineme_chi_edu_mid_school_label8)
+        Me.maineme_chi_edu_school_type_panel8.Controls.Add(Me.maineme_chi_edu_ele_school_label8)
+        Me.maineme_chi_edu_school_type_panel8.Controls.Add(Me.maineme_chi_edu_kind_school_label8)
+        Me.maineme_chi_edu_school_type_panel8.Location = New System.Drawing.Point(3, 26)
+        Me.maineme_chi_edu_school_type_panel8.Name = "maineme_chi_edu_school_type_panel8"
+        Me.maineme_chi_edu_school_type_panel8.Size = New System.Drawing.Size(947, 46)
+        Me.maineme_chi_edu_school_type_panel8.TabIndex = 10
+        '
+        'maineme_chi_edu_area_mno8
+        '
+        Me.maineme_chi_edu_area_mno8.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_8BindingSource, "area_mno", True))
+        Me.maineme_chi_edu_area_mno8.DataSource = Me.Areamst71BindingSource
+        Me.maineme_chi_edu_area_mno8.DisplayMember = "area_name"
+        Me.maineme_chi_edu_area_mno8.FormattingEnabled = True
+        Me.maineme_chi_edu_area_mno8.Location = New System.Drawing.Point(730, 19)
+        Me.maineme_chi_edu_area_mno8.Name = "maineme_chi_edu_area_mno8"
+        Me.maineme_chi_edu_area_mno8.Size = New System.Drawing.Size(100, 20)
+        Me.maineme_chi_edu_area_mno8.TabIndex = 0
+        Me.maineme_chi_edu_area_mno8.ValueMember = "area_name"
+        '
+        'maineme_chi_edu_area_label8
+        '
+        Me.maineme_chi_edu_area_label8.AutoSize = True
+        Me.maineme_chi_edu_area_label8.Location = New System.Drawing.Point(730, 3)
+        Me.maineme_chi_edu_area_label8.Name = "maineme_chi_edu_area_label8"
+        Me.maineme_chi_edu_area_label8.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_area_label8.TabIndex = 1
+        Me.maineme_chi_edu_area_label8.Text = "住まい"
+        '
+        'maineme_chi_edu_study_mno8
+        '
+        Me.maineme_chi_edu_study_mno8.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_8BindingSource, "study_mno", True))
+        Me.maineme_chi_edu_study_mno8.DataSource = Me.Studymst71BindingSource
+        Me.maineme_chi_edu_study_mno8.DisplayMember = "study_name"
+        Me.maineme_chi_edu_study_mno8.FormattingEnabled = True
+        Me.maineme_chi_edu_study_mno8.Location = New System.Drawing.Point(620, 19)
+        Me.maineme_chi_edu_study_mno8.Name = "maineme_chi_edu_study_mno8"
+        Me.maineme_chi_edu_study_mno8.Size = New System.Drawing.Size(100, 20)
+        Me.maineme_chi_edu_study_mno8.TabIndex = 2
+        Me.maineme_chi_edu_study_mno8.ValueMember = "study_name"
+        '
+        'maineme_chi_edu_colleges_label8
+        '
+        Me.maineme_chi_edu_colleges_label8.AutoSize = True
+        Me.maineme_chi_edu_colleges_label8.Location = New System.Drawing.Point(620, 3)
+        Me.maineme_chi_edu_colleges_label8.Name = "maineme_chi_edu_colleges_label8"
+        Me.maineme_chi_edu_colleges_label8.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_colleges_label8.TabIndex = 3
+        Me.maineme_chi_edu_colleges_label8.Text = "学部"
+        '
+        'maineme_chi_edu_college_mno8
+        '
+        Me.maineme_chi_edu_college_mno8.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_8BindingSource, "collenge_mno", True))
+        Me.maineme_chi_edu_college_mno8.DataSource = Me.Collengemst71BindingSource
+        Me.maineme_chi_edu_college_mno8.DisplayMember = "collenge_name"
+        Me.maineme_chi_edu_college_mno8.FormattingEnabled = True
+        Me.maineme_chi_edu_college_mno8.Location = New System.Drawing.Point(510, 19)
+        Me.maineme_chi_edu_college_mno8.Name = "maineme_chi_edu_college_mno8"
+        Me.maineme_chi_edu_college_mno8.Size = New System.Drawing.Size(100, 20)
+        Me.maineme_chi_edu_college_mno8.TabIndex = 4
+        Me.maineme_chi_edu_college_mno8.ValueMember = "collenge_name"
+        '
+        'maineme_chi_edu_high_school_mno8
+        '
+        Me.maineme_chi_edu_high_school_mno8.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_8BindingSource, "high_school_mno", True))
+        Me.maineme_chi_edu_high_school_mno8.DataSource = Me.Schoolmstme7BindingSource
+        Me.maineme_chi_edu_high_school_mno8.DisplayMember = "school_name"
+        Me.maineme_chi_edu_high_school_mno8.FormattingEnabled = True
+        Me.maineme_chi_edu_high_school_mno8.Location = New System.Drawing.Point(400, 19)
+        Me.maineme_chi_edu_high_school_mno8.Name = "maineme_chi_edu_high_school_mno8"
+        Me.maineme_chi_edu_high_school_mno8.Size = New System.Drawing.Size(100, 20)
+        Me.maineme_chi_edu_high_school_mno8.TabIndex = 5
+        Me.maineme_chi_edu_high_school_mno8.ValueMember = "school_name"
+        '
+        'maineme_chi_edu_mid_school_mno8
+        '
+        Me.maineme_chi_edu_mid_school_mno8.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_8BindingSource, "mid_school_mno", True))
+        Me.maineme_chi_edu_mid_school_mno8.DataSource = Me.Schoolmstme71BindingSource
+        Me.maineme_chi_edu_mid_school_mno8.DisplayMember = "school_name"
+        Me.maineme_chi_edu_mid_school_mno8.FormattingEnabled = True
+        Me.maineme_chi_edu_mid_school_mno8.Location = New System.Drawing.Point(290, 19)
+        Me.maineme_chi_edu_mid_school_mno8.Name = "maineme_chi_edu_mid_school_mno8"
+        Me.maineme_chi_edu_mid_school_mno8.Size = New System.Drawing.Size(100, 20)
+        Me.maineme_chi_edu_mid_school_mno8.TabIndex = 6
+        Me.maineme_chi_edu_mid_school_mno8.ValueMember = "school_name"
+        '
+        'maineme_chi_edu_ele_school_mno8
+        '
+        Me.maineme_chi_edu_ele_school_mno8.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_8BindingSource, "ele_school_mno", True))
+        Me.maineme_chi_edu_ele_school_mno8.DataSource = Me.Schoolmstme72BindingSource
+        Me.maineme_chi_edu_ele_school_mno8.DisplayMember = "school_name"
+        Me.maineme_chi_edu_ele_school_mno8.FormattingEnabled = True
+        Me.maineme_chi_edu_ele_school_mno8.Location = New System.Drawing.Point(180, 19)
+        Me.maineme_chi_edu_ele_school_mno8.Name = "maineme_chi_edu_ele_school_mno8"
+        Me.maineme_chi_edu_ele_school_mno8.Size = New System.Drawing.Size(100, 20)
+        Me.maineme_chi_edu_ele_school_mno8.TabIndex = 7
+        Me.maineme_chi_edu_ele_school_mno8.ValueMember = "school_name"
+        '
+        'maineme_chi_edu_kind_school_mno8
+        '
+        Me.maineme_chi_edu_kind_school_mno8.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_8BindingSource, "kind_school_mno", True))
+        Me.maineme_chi_edu_kind_school_mno8.DataSource = Me.Schoolmstme73BindingSource
+        Me.maineme_chi_edu_kind_school_mno8.DisplayMember = "school_name"
+        Me.maineme_chi_edu_kind_school_mno8.FormattingEnabled = True
+        Me.maineme_chi_edu_kind_school_mno8.Location = New System.Drawing.Point(70, 19)
+        Me.maineme_chi_edu_kind_school_mno8.Name = "maineme_chi_edu_kind_school_mno8"
+        Me.maineme_chi_edu_kind_school_mno8.Size = New System.Drawing.Size(100, 20)
+        Me.maineme_chi_edu_kind_school_mno8.TabIndex = 8
+        Me.maineme_chi_edu_kind_school_mno8.ValueMember = "school_name"
+        '
+        'maineme_chi_edu_school_type_label8
+        '
+        Me.maineme_chi_edu_school_type_label8.AutoSize = True
+        Me.maineme_chi_edu_school_type_label8.Location = New System.Drawing.Point(5, 24)
+        Me.maineme_chi_edu_school_type_label8.Name = "maineme_chi_edu_school_type_label8"
+        Me.maineme_chi_edu_school_type_label8.Size = New System.Drawing.Size(60, 12)
+        Me.maineme_chi_edu_school_type_label8.TabIndex = 9
+        Me.maineme_chi_edu_school_type_label8.Text = "学校種別"
+        '
+        'maineme_chi_edu_college_label8
+        '
+        Me.maineme_chi_edu_college_label8.AutoSize = True
+        Me.maineme_chi_edu_college_label8.Location = New System.Drawing.Point(510, 3)
+        Me.maineme_chi_edu_college_label8.Name = "maineme_chi_edu_college_label8"
+        Me.maineme_chi_edu_college_label8.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_college_label8.TabIndex = 10
+        Me.maineme_chi_edu_college_label8.Text = "大学"
+        '
+        'maineme_chi_edu_high_school_label8
+        '
+        Me.maineme_chi_edu_high_school_label8.AutoSize = True
+        Me.maineme_chi_edu_high_school_label8.Location = New System.Drawing.Point(400, 3)
+        Me.maineme_chi_edu_high_school_label8.Name = "maineme_chi_edu_high_school_label8"
+        Me.maineme_chi_edu_high_school_label8.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_high_school_label8.TabIndex = 11
+        Me.maineme_chi_edu_high_school_label8.Text = "高校"
+        '
+        'maineme_chi_edu_mid_school_label8
+        '
+        Me.maineme_chi_edu_mid_school_label8.AutoSize = True
+        Me.maineme_chi_edu_mid_school_label8.Location = New System.Drawing.Point(290, 3)
+        Me.maineme_chi_edu_mid_school_label8.Name = "maineme_chi_edu_mid_school_label8"
+        Me.maineme_chi_edu_mid_school_label8.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_mid_school_label8.TabIndex = 12
+        Me.maineme_chi_edu_mid_school_label8.Text = "中学校"
+        '
+        'maineme_chi_edu_ele_school_label8
+        '
+        Me.maineme_chi_edu_ele_school_label8.AutoSize = True
+        Me.maineme_chi_edu_ele_school_label8.Location = New System.Drawing.Point(180, 3)
+        Me.maineme_chi_edu_ele_school_label8.Name = "maineme_chi_edu_ele_school_label8"
+        Me.maineme_chi_edu_ele_school_label8.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_ele_school_label8.TabIndex = 13
+        Me.maineme_chi_edu_ele_school_label8.Text = "小学校"
+        '
+        'maineme_chi_edu_kind_school_label8
+        '
+        Me.maineme_chi_edu_kind_school_label8.AutoSize = True
+        Me.maineme_chi_edu_kind_school_label8.Location = New System.Drawing.Point(70, 3)
+        Me.maineme_chi_edu_kind_school_label8.Name = "maineme_chi_edu_kind_school_label8"
+        Me.maineme_chi_edu_kind_school_label8.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_kind_school_label8.TabIndex = 14
+        Me.maineme_chi_edu_kind_school_label8.Text = "幼稚園"
+        '
+        'maineme_chi_edu_all_val_panel8
+        '
+        Me.maineme_chi_edu_all_val_panel8.Controls.Add(Me.maineme_chi_edu_all_vals_label8)
+        Me.maineme_chi_edu_all_val_panel8.Controls.Add(Me.maineme_chi_edu_all_val_label8)
+        Me.maineme_chi_edu_all_val_panel8.Controls.Add(Me.maineme_chi_edu_all_upval_label8)
+        Me.maineme_chi_edu_all_val_panel8.Location = New System.Drawing.Point(851, 74)
+        Me.maineme_chi_edu_all_val_panel8.Name = "maineme_chi_edu_all_val_panel8"
+        Me.maineme_chi_edu_all_val_panel8.Size = New System.Drawing.Size(97, 46)
+        Me.maineme_chi_edu_all_val_panel8.TabIndex = 11
+        '
+        'maineme_chi_edu_all_vals_label8
+        '
+        Me.maineme_chi_edu_all_vals_label8.AutoSize = True
+        Me.maineme_chi_edu_all_vals_label8.Location = New System.Drawing.Point(3, 3)
+        Me.maineme_chi_edu_all_vals_label8.Name = "maineme_chi_edu_all_vals_label8"
+        Me.maineme_chi_edu_all_vals_label8.Size = New System.Drawing.Size(60, 12)
+        Me.maineme_chi_edu_all_vals_label8.TabIndex = 0
+        Me.maineme_chi_edu_all_vals_label8.Text = "合計金額"
+        '
+        'maineme_chi_edu_all_val_label8
+        '
+        Me.maineme_chi_edu_all_val_label8.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_8BindingSource, "all_val", True))
+        Me.maineme_chi_edu_all_val_label8.Location = New System.Drawing.Point(3, 17)
+        Me.maineme_chi_edu_all_val_label8.Name = "maineme_chi_edu_all_val_label8"
+        Me.maineme_chi_edu_all_val_label8.Size = New System.Drawing.Size(80, 12)
+        Me.maineme_chi_edu_all_val_label8.TabIndex = 1
+        '
+        'maineme_chi_edu_all_upval_label8
+        '
+        Me.maineme_chi_edu_all_upval_label8.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_8BindingSource, "upall_val", True))
+        Me.maineme_chi_edu_all_upval_label8.Location = New System.Drawing.Point(3, 30)
+        Me.maineme_chi_edu_all_upval_label8.Name = "maineme_chi_edu_all_upval_label8"
+        Me.maineme_chi_edu_all_upval_label8.Size = New System.Drawing.Size(80, 12)
+        Me.maineme_chi_edu_all_upval_label8.TabIndex = 2
         '
         'maineme_child_edu_all_panel
         '
         Me.maineme_child_edu_all_panel.Controls.Add(Me.maineme_child_edu_all_label)
         Me.maineme_child_edu_all_panel.Controls.Add(Me.maineme_child_edu_all_text)
+        Me.maineme_child_edu_all_panel.Dock = System.Windows.Forms.DockStyle.Top
         Me.maineme_child_edu_all_panel.Location = New System.Drawing.Point(6, 1062)
         Me.maineme_child_edu_all_panel.Name = "maineme_child_edu_all_panel"
         Me.maineme_child_edu_all_panel.Size = New System.Drawing.Size(202, 29)
@@ -2964,6 +3034,7 @@ Partial Class Form1
         'maineme_child_mar_panel
         '
         Me.maineme_child_mar_panel.Controls.Add(Me.maineme_child_mar_group)
+        Me.maineme_child_mar_panel.Dock = System.Windows.Forms.DockStyle.Top
         Me.maineme_child_mar_panel.Location = New System.Drawing.Point(3, 1118)
         Me.maineme_child_mar_panel.Name = "maineme_child_mar_panel"
         Me.maineme_child_mar_panel.Size = New System.Drawing.Size(975, 221)
@@ -3012,7 +3083,7 @@ Partial Class Form1
         Me.mainemechildmar_fsno_colum.HeaderText = "お子様"
         Me.mainemechildmar_fsno_colum.Name = "mainemechildmar_fsno_colum"
         Me.mainemechildmar_fsno_colum.ValueMember = "fam_name"
-        Me.mainemechildmar_fsno_colum.Width = 60
+        Me.mainemechildmar_fsno_colum.Width = 90
         '
         'mainemechildmar_hopeaidage_colum
         '
@@ -3461,8 +3532,9 @@ Partial Class Form1
         'subeme_durable_goods_group
         '
         Me.subeme_durable_goods_group.Controls.Add(Me.subeme_durable_goods_chk)
-        Me.subeme_durable_goods_group.Controls.Add(Me.subeme_durable_goods_chg)
+        Me.subeme_durable_goods_group.Controls.Add(Me.subeme_durable_goods_chg_label)
         Me.subeme_durable_goods_group.Controls.Add(Me.subeme_durable_goods_chg_combo)
+        Me.subeme_durable_goods_group.Controls.Add(Me.subeme_durable_goods_chg)
         Me.subeme_durable_goods_group.Controls.Add(Me.subeme_durable_goods_datalist)
         Me.subeme_durable_goods_group.Controls.Add(Me.subeme_durable_goods_all_panel)
         Me.subeme_durable_goods_group.Location = New System.Drawing.Point(3, 3)
@@ -3483,13 +3555,14 @@ Partial Class Form1
         Me.subeme_durable_goods_chk.Text = "該当なし"
         Me.subeme_durable_goods_chk.UseVisualStyleBackColor = True
         '
-        'subeme_durable_goods_chg
+        'subeme_durable_goods_chg_label
         '
-        Me.subeme_durable_goods_chg.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Emergencypattbl1BindingSource, "durable_goods_val", True))
-        Me.subeme_durable_goods_chg.Location = New System.Drawing.Point(77, 18)
-        Me.subeme_durable_goods_chg.Name = "subeme_durable_goods_chg"
-        Me.subeme_durable_goods_chg.Size = New System.Drawing.Size(90, 19)
-        Me.subeme_durable_goods_chg.TabIndex = 1
+        Me.subeme_durable_goods_chg_label.AutoSize = True
+        Me.subeme_durable_goods_chg_label.Location = New System.Drawing.Point(77, 22)
+        Me.subeme_durable_goods_chg_label.Name = "subeme_durable_goods_chg_label"
+        Me.subeme_durable_goods_chg_label.Size = New System.Drawing.Size(26, 12)
+        Me.subeme_durable_goods_chg_label.TabIndex = 1
+        Me.subeme_durable_goods_chg_label.Text = "変更"
         '
         'subeme_durable_goods_chg_combo
         '
@@ -3497,11 +3570,19 @@ Partial Class Form1
         Me.subeme_durable_goods_chg_combo.DataSource = Me.Changemst3BindingSource
         Me.subeme_durable_goods_chg_combo.DisplayMember = "change_name"
         Me.subeme_durable_goods_chg_combo.FormattingEnabled = True
-        Me.subeme_durable_goods_chg_combo.Location = New System.Drawing.Point(173, 18)
+        Me.subeme_durable_goods_chg_combo.Location = New System.Drawing.Point(105, 18)
         Me.subeme_durable_goods_chg_combo.Name = "subeme_durable_goods_chg_combo"
         Me.subeme_durable_goods_chg_combo.Size = New System.Drawing.Size(100, 20)
         Me.subeme_durable_goods_chg_combo.TabIndex = 2
         Me.subeme_durable_goods_chg_combo.ValueMember = "change_name"
+        '
+        'subeme_durable_goods_chg
+        '
+        Me.subeme_durable_goods_chg.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Emergencypattbl1BindingSource, "durable_goods_val", True))
+        Me.subeme_durable_goods_chg.Location = New System.Drawing.Point(211, 18)
+        Me.subeme_durable_goods_chg.Name = "subeme_durable_goods_chg"
+        Me.subeme_durable_goods_chg.Size = New System.Drawing.Size(90, 19)
+        Me.subeme_durable_goods_chg.TabIndex = 3
         '
         'subeme_durable_goods_datalist
         '
@@ -3513,7 +3594,7 @@ Partial Class Form1
         Me.subeme_durable_goods_datalist.Name = "subeme_durable_goods_datalist"
         Me.subeme_durable_goods_datalist.RowTemplate.Height = 21
         Me.subeme_durable_goods_datalist.Size = New System.Drawing.Size(951, 130)
-        Me.subeme_durable_goods_datalist.TabIndex = 3
+        Me.subeme_durable_goods_datalist.TabIndex = 4
         '
         'subemedurablegoods_name_colum
         '
@@ -3599,7 +3680,7 @@ Partial Class Form1
         Me.subeme_durable_goods_all_panel.Location = New System.Drawing.Point(6, 176)
         Me.subeme_durable_goods_all_panel.Name = "subeme_durable_goods_all_panel"
         Me.subeme_durable_goods_all_panel.Size = New System.Drawing.Size(190, 29)
-        Me.subeme_durable_goods_all_panel.TabIndex = 4
+        Me.subeme_durable_goods_all_panel.TabIndex = 5
         '
         'subeme_durable_goods_all_label
         '
@@ -3637,8 +3718,9 @@ Partial Class Form1
         'subeme_leisure_group
         '
         Me.subeme_leisure_group.Controls.Add(Me.subeme_leisure_chk)
-        Me.subeme_leisure_group.Controls.Add(Me.subeme_leisure_chg)
+        Me.subeme_leisure_group.Controls.Add(Me.subeme_leisure_chg_label)
         Me.subeme_leisure_group.Controls.Add(Me.subeme_leisure_chg_combo)
+        Me.subeme_leisure_group.Controls.Add(Me.subeme_leisure_chg)
         Me.subeme_leisure_group.Controls.Add(Me.subeme_leisure_datalist)
         Me.subeme_leisure_group.Controls.Add(Me.subeme_leisure_all_panel)
         Me.subeme_leisure_group.Location = New System.Drawing.Point(3, 3)
@@ -3659,13 +3741,14 @@ Partial Class Form1
         Me.subeme_leisure_chk.Text = "該当なし"
         Me.subeme_leisure_chk.UseVisualStyleBackColor = True
         '
-        'subeme_leisure_chg
+        'subeme_leisure_chg_label
         '
-        Me.subeme_leisure_chg.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Emergencypattbl1BindingSource, "leisure_val", True))
-        Me.subeme_leisure_chg.Location = New System.Drawing.Point(77, 18)
-        Me.subeme_leisure_chg.Name = "subeme_leisure_chg"
-        Me.subeme_leisure_chg.Size = New System.Drawing.Size(90, 19)
-        Me.subeme_leisure_chg.TabIndex = 1
+        Me.subeme_leisure_chg_label.AutoSize = True
+        Me.subeme_leisure_chg_label.Location = New System.Drawing.Point(77, 22)
+        Me.subeme_leisure_chg_label.Name = "subeme_leisure_chg_label"
+        Me.subeme_leisure_chg_label.Size = New System.Drawing.Size(26, 12)
+        Me.subeme_leisure_chg_label.TabIndex = 1
+        Me.subeme_leisure_chg_label.Text = "変更"
         '
         'subeme_leisure_chg_combo
         '
@@ -3673,11 +3756,19 @@ Partial Class Form1
         Me.subeme_leisure_chg_combo.DataSource = Me.Changemst4BindingSource
         Me.subeme_leisure_chg_combo.DisplayMember = "change_name"
         Me.subeme_leisure_chg_combo.FormattingEnabled = True
-        Me.subeme_leisure_chg_combo.Location = New System.Drawing.Point(173, 18)
+        Me.subeme_leisure_chg_combo.Location = New System.Drawing.Point(105, 18)
         Me.subeme_leisure_chg_combo.Name = "subeme_leisure_chg_combo"
         Me.subeme_leisure_chg_combo.Size = New System.Drawing.Size(100, 20)
         Me.subeme_leisure_chg_combo.TabIndex = 2
         Me.subeme_leisure_chg_combo.ValueMember = "change_name"
+        '
+        'subeme_leisure_chg
+        '
+        Me.subeme_leisure_chg.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Emergencypattbl1BindingSource, "leisure_val", True))
+        Me.subeme_leisure_chg.Location = New System.Drawing.Point(211, 18)
+        Me.subeme_leisure_chg.Name = "subeme_leisure_chg"
+        Me.subeme_leisure_chg.Size = New System.Drawing.Size(90, 19)
+        Me.subeme_leisure_chg.TabIndex = 3
         '
         'subeme_leisure_datalist
         '
@@ -3689,7 +3780,7 @@ Partial Class Form1
         Me.subeme_leisure_datalist.Name = "subeme_leisure_datalist"
         Me.subeme_leisure_datalist.RowTemplate.Height = 21
         Me.subeme_leisure_datalist.Size = New System.Drawing.Size(951, 130)
-        Me.subeme_leisure_datalist.TabIndex = 3
+        Me.subeme_leisure_datalist.TabIndex = 4
         '
         'subemeleisure_name_colum
         '
@@ -3775,7 +3866,7 @@ Partial Class Form1
         Me.subeme_leisure_all_panel.Location = New System.Drawing.Point(6, 176)
         Me.subeme_leisure_all_panel.Name = "subeme_leisure_all_panel"
         Me.subeme_leisure_all_panel.Size = New System.Drawing.Size(202, 29)
-        Me.subeme_leisure_all_panel.TabIndex = 4
+        Me.subeme_leisure_all_panel.TabIndex = 5
         '
         'subeme_leisure_all_label
         '
@@ -3813,8 +3904,9 @@ Partial Class Form1
         'subeme_second_life_group
         '
         Me.subeme_second_life_group.Controls.Add(Me.subeme_second_life_chk)
-        Me.subeme_second_life_group.Controls.Add(Me.subeme_second_life_chg)
+        Me.subeme_second_life_group.Controls.Add(Me.subeme_second_life_chg_label)
         Me.subeme_second_life_group.Controls.Add(Me.subeme_second_life_chg_combo)
+        Me.subeme_second_life_group.Controls.Add(Me.subeme_second_life_chg)
         Me.subeme_second_life_group.Controls.Add(Me.subeme_second_life_datalist)
         Me.subeme_second_life_group.Controls.Add(Me.subeme_second_life_all_panel)
         Me.subeme_second_life_group.Location = New System.Drawing.Point(3, 3)
@@ -3835,13 +3927,14 @@ Partial Class Form1
         Me.subeme_second_life_chk.Text = "該当なし"
         Me.subeme_second_life_chk.UseVisualStyleBackColor = True
         '
-        'subeme_second_life_chg
+        'subeme_second_life_chg_label
         '
-        Me.subeme_second_life_chg.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Emergencypattbl1BindingSource, "second_life_val", True))
-        Me.subeme_second_life_chg.Location = New System.Drawing.Point(77, 18)
-        Me.subeme_second_life_chg.Name = "subeme_second_life_chg"
-        Me.subeme_second_life_chg.Size = New System.Drawing.Size(90, 19)
-        Me.subeme_second_life_chg.TabIndex = 1
+        Me.subeme_second_life_chg_label.AutoSize = True
+        Me.subeme_second_life_chg_label.Location = New System.Drawing.Point(77, 22)
+        Me.subeme_second_life_chg_label.Name = "subeme_second_life_chg_label"
+        Me.subeme_second_life_chg_label.Size = New System.Drawing.Size(26, 12)
+        Me.subeme_second_life_chg_label.TabIndex = 1
+        Me.subeme_second_life_chg_label.Text = "変更"
         '
         'subeme_second_life_chg_combo
         '
@@ -3849,11 +3942,19 @@ Partial Class Form1
         Me.subeme_second_life_chg_combo.DataSource = Me.Changemst5BindingSource
         Me.subeme_second_life_chg_combo.DisplayMember = "change_name"
         Me.subeme_second_life_chg_combo.FormattingEnabled = True
-        Me.subeme_second_life_chg_combo.Location = New System.Drawing.Point(173, 18)
+        Me.subeme_second_life_chg_combo.Location = New System.Drawing.Point(105, 18)
         Me.subeme_second_life_chg_combo.Name = "subeme_second_life_chg_combo"
         Me.subeme_second_life_chg_combo.Size = New System.Drawing.Size(100, 20)
         Me.subeme_second_life_chg_combo.TabIndex = 2
         Me.subeme_second_life_chg_combo.ValueMember = "change_name"
+        '
+        'subeme_second_life_chg
+        '
+        Me.subeme_second_life_chg.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Emergencypattbl1BindingSource, "second_life_val", True))
+        Me.subeme_second_life_chg.Location = New System.Drawing.Point(211, 18)
+        Me.subeme_second_life_chg.Name = "subeme_second_life_chg"
+        Me.subeme_second_life_chg.Size = New System.Drawing.Size(90, 19)
+        Me.subeme_second_life_chg.TabIndex = 3
         '
         'subeme_second_life_datalist
         '
@@ -3865,7 +3966,7 @@ Partial Class Form1
         Me.subeme_second_life_datalist.Name = "subeme_second_life_datalist"
         Me.subeme_second_life_datalist.RowTemplate.Height = 21
         Me.subeme_second_life_datalist.Size = New System.Drawing.Size(951, 130)
-        Me.subeme_second_life_datalist.TabIndex = 3
+        Me.subeme_second_life_datalist.TabIndex = 4
         '
         'subemesecondlife_yutoristartage_colum
         '
@@ -3923,7 +4024,7 @@ Partial Class Form1
         Me.subeme_second_life_all_panel.Location = New System.Drawing.Point(6, 176)
         Me.subeme_second_life_all_panel.Name = "subeme_second_life_all_panel"
         Me.subeme_second_life_all_panel.Size = New System.Drawing.Size(214, 29)
-        Me.subeme_second_life_all_panel.TabIndex = 4
+        Me.subeme_second_life_all_panel.TabIndex = 5
         '
         'subeme_second_life_all_label
         '
@@ -4012,8 +4113,8 @@ Partial Class Form1
         '
         'subeme_child_lifeeve_tab_panel
         '
-        Me.subeme_child_lifeeve_tab_panel.Controls.Add(Me.subeme_child_edu_panel)
         Me.subeme_child_lifeeve_tab_panel.Controls.Add(Me.subeme_child_mar_panel)
+        Me.subeme_child_lifeeve_tab_panel.Controls.Add(Me.subeme_child_edu_panel)
         Me.subeme_child_lifeeve_tab_panel.Dock = System.Windows.Forms.DockStyle.Fill
         Me.subeme_child_lifeeve_tab_panel.AutoScroll = True
         Me.subeme_child_lifeeve_tab_panel.Name = "subeme_child_lifeeve_tab_panel"
@@ -4021,16 +4122,23 @@ Partial Class Form1
         '
         'subeme_child_edu_panel
         '
+        Me.subeme_child_edu_panel.AutoSize = True
+        Me.subeme_child_edu_panel.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
         Me.subeme_child_edu_panel.Controls.Add(Me.subeme_child_edu_group)
+        Me.subeme_child_edu_panel.Dock = System.Windows.Forms.DockStyle.Top
         Me.subeme_child_edu_panel.Location = New System.Drawing.Point(3, 3)
         Me.subeme_child_edu_panel.Name = "subeme_child_edu_panel"
+        Me.subeme_child_edu_panel.Padding = New System.Windows.Forms.Padding(3, 3, 3, 3)
         Me.subeme_child_edu_panel.Size = New System.Drawing.Size(969, 1111)
         Me.subeme_child_edu_panel.TabIndex = 0
         '
         'subeme_child_edu_group
         '
+        Me.subeme_child_edu_group.AutoSize = True
+        Me.subeme_child_edu_group.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
         Me.subeme_child_edu_group.Controls.Add(Me.subeme_child_edu_chk)
         Me.subeme_child_edu_group.Controls.Add(Me.subeme_child_edu_kind_att_label)
+        Me.subeme_child_edu_group.Controls.Add(Me.subeme_child_edu_all_panel)
         Me.subeme_child_edu_group.Controls.Add(Me.subeme_chi_edu8)
         Me.subeme_child_edu_group.Controls.Add(Me.subeme_chi_edu7)
         Me.subeme_child_edu_group.Controls.Add(Me.subeme_chi_edu6)
@@ -4039,9 +4147,10 @@ Partial Class Form1
         Me.subeme_child_edu_group.Controls.Add(Me.subeme_chi_edu3)
         Me.subeme_child_edu_group.Controls.Add(Me.subeme_chi_edu2)
         Me.subeme_child_edu_group.Controls.Add(Me.subeme_chi_edu1)
-        Me.subeme_child_edu_group.Controls.Add(Me.subeme_child_edu_all_panel)
+        Me.subeme_child_edu_group.Dock = System.Windows.Forms.DockStyle.Top
         Me.subeme_child_edu_group.Location = New System.Drawing.Point(3, 3)
         Me.subeme_child_edu_group.Name = "subeme_child_edu_group"
+        Me.subeme_child_edu_group.Padding = New System.Windows.Forms.Padding(6, 25, 6, 6)
         Me.subeme_child_edu_group.Size = New System.Drawing.Size(963, 1101)
         Me.subeme_child_edu_group.TabIndex = 0
         Me.subeme_child_edu_group.TabStop = False
@@ -4067,2951 +4176,487 @@ Partial Class Form1
         Me.subeme_child_edu_kind_att_label.TabIndex = 1
         Me.subeme_child_edu_kind_att_label.Text = "※幼稚園から大学までの教育費を入力してください。"
         '
-        'subeme_chi_edu8
-        '
-        Me.subeme_chi_edu8.Controls.Add(Me.subeme_chi_edu_grade_label8)
-        Me.subeme_chi_edu8.Controls.Add(Me.subeme_chi_edu_year_label8)
-        Me.subeme_chi_edu8.Controls.Add(Me.subeme_chi_edu_year_text8)
-        Me.subeme_chi_edu8.Controls.Add(Me.subeme_chi_edu_status_label8)
-        Me.subeme_chi_edu8.Controls.Add(Me.subeme_chi_edu_status_combo8)
-        Me.subeme_chi_edu8.Controls.Add(Me.subeme_chi_edu_fs_age_label8)
-        Me.subeme_chi_edu8.Controls.Add(Me.subeme_chi_edu_age_label8)
-        Me.subeme_chi_edu8.Controls.Add(Me.subeme_chi_edu_fsno_label8)
-        Me.subeme_chi_edu8.Controls.Add(Me.subeme_chi_edu_fsno_text8)
-        Me.subeme_chi_edu8.Controls.Add(Me.subeme_chi_edu_school_val_panel8)
-        Me.subeme_chi_edu8.Controls.Add(Me.subeme_chi_edu_school_type_panel8)
-        Me.subeme_chi_edu8.Controls.Add(Me.subeme_chi_edu_all_val_panel8)
-        Me.subeme_chi_edu8.Location = New System.Drawing.Point(6, 38)
-        Me.subeme_chi_edu8.Name = "subeme_chi_edu8"
-        Me.subeme_chi_edu8.Size = New System.Drawing.Size(951, 124)
-        Me.subeme_chi_edu8.TabIndex = 2
-        '
-        'subeme_chi_edu_grade_label8
-        '
-        Me.subeme_chi_edu_grade_label8.AutoSize = True
-        Me.subeme_chi_edu_grade_label8.Location = New System.Drawing.Point(413, 8)
-        Me.subeme_chi_edu_grade_label8.Name = "subeme_chi_edu_grade_label8"
-        Me.subeme_chi_edu_grade_label8.Size = New System.Drawing.Size(30, 12)
-        Me.subeme_chi_edu_grade_label8.TabIndex = 0
-        Me.subeme_chi_edu_grade_label8.Text = "年生"
-        '
-        'subeme_chi_edu_year_label8
-        '
-        Me.subeme_chi_edu_year_label8.AutoSize = True
-        Me.subeme_chi_edu_year_label8.Location = New System.Drawing.Point(351, 8)
-        Me.subeme_chi_edu_year_label8.Name = "subeme_chi_edu_year_label8"
-        Me.subeme_chi_edu_year_label8.Size = New System.Drawing.Size(30, 12)
-        Me.subeme_chi_edu_year_label8.TabIndex = 1
-        Me.subeme_chi_edu_year_label8.Text = "学年"
-        '
-        'subeme_chi_edu_year_text8
-        '
-        Me.subeme_chi_edu_year_text8.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_8BindingSource, "sch_status_grade", True))
-        Me.subeme_chi_edu_year_text8.Location = New System.Drawing.Point(387, 8)
-        Me.subeme_chi_edu_year_text8.Name = "subeme_chi_edu_year_text8"
-        Me.subeme_chi_edu_year_text8.Size = New System.Drawing.Size(20, 12)
-        Me.subeme_chi_edu_year_text8.TabIndex = 2
-        '
-        'subeme_chi_edu_status_label8
-        '
-        Me.subeme_chi_edu_status_label8.AutoSize = True
-        Me.subeme_chi_edu_status_label8.Location = New System.Drawing.Point(229, 8)
-        Me.subeme_chi_edu_status_label8.Name = "subeme_chi_edu_status_label8"
-        Me.subeme_chi_edu_status_label8.Size = New System.Drawing.Size(50, 12)
-        Me.subeme_chi_edu_status_label8.TabIndex = 3
-        Me.subeme_chi_edu_status_label8.Text = "就学状況"
-        '
-        'subeme_chi_edu_status_combo8
-        '
-        Me.subeme_chi_edu_status_combo8.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_8BindingSource, "sch_status_mno", True))
-        Me.subeme_chi_edu_status_combo8.Location = New System.Drawing.Point(285, 8)
-        Me.subeme_chi_edu_status_combo8.Name = "subeme_chi_edu_status_combo8"
-        Me.subeme_chi_edu_status_combo8.Size = New System.Drawing.Size(60, 12)
-        Me.subeme_chi_edu_status_combo8.TabIndex = 4
-        '
-        'subeme_chi_edu_fs_age_label8
-        '
-        Me.subeme_chi_edu_fs_age_label8.AutoSize = True
-        Me.subeme_chi_edu_fs_age_label8.Location = New System.Drawing.Point(183, 8)
-        Me.subeme_chi_edu_fs_age_label8.Name = "subeme_chi_edu_fs_age_label8"
-        Me.subeme_chi_edu_fs_age_label8.Size = New System.Drawing.Size(40, 12)
-        Me.subeme_chi_edu_fs_age_label8.TabIndex = 5
-        '
-        'subeme_chi_edu_age_label8
-        '
-        Me.subeme_chi_edu_age_label8.AutoSize = True
-        Me.subeme_chi_edu_age_label8.Location = New System.Drawing.Point(147, 8)
-        Me.subeme_chi_edu_age_label8.Name = "subeme_chi_edu_age_label8"
-        Me.subeme_chi_edu_age_label8.Size = New System.Drawing.Size(30, 12)
-        Me.subeme_chi_edu_age_label8.TabIndex = 6
-        Me.subeme_chi_edu_age_label8.Text = "年齢"
-        '
-        'subeme_chi_edu_fsno_label8
-        '
-        Me.subeme_chi_edu_fsno_label8.AutoSize = True
-        Me.subeme_chi_edu_fsno_label8.Location = New System.Drawing.Point(5, 8)
-        Me.subeme_chi_edu_fsno_label8.Name = "subeme_chi_edu_fsno_label8"
-        Me.subeme_chi_edu_fsno_label8.Size = New System.Drawing.Size(40, 12)
-        Me.subeme_chi_edu_fsno_label8.TabIndex = 7
-        Me.subeme_chi_edu_fsno_label8.Text = "お子様"
-        '
-        'subeme_chi_edu_fsno_text8
-        '
-        Me.subeme_chi_edu_fsno_text8.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_8BindingSource, "child_edu_fs_no", True))
-        Me.subeme_chi_edu_fsno_text8.Location = New System.Drawing.Point(51, 8)
-        Me.subeme_chi_edu_fsno_text8.Name = "subeme_chi_edu_fsno_text8"
-        Me.subeme_chi_edu_fsno_text8.Size = New System.Drawing.Size(90, 12)
-        Me.subeme_chi_edu_fsno_text8.TabIndex = 8
-        '
-        'subeme_chi_edu_school_val_panel8
-        '
-        Me.subeme_chi_edu_school_val_panel8.Controls.Add(Me.subeme_chi_edu_college_school_val8)
-        Me.subeme_chi_edu_school_val_panel8.Controls.Add(Me.subeme_chi_edu_kind_school_val8)
-        Me.subeme_chi_edu_school_val_panel8.Controls.Add(Me.subeme_chi_edu_colleges_val_label8)
-        Me.subeme_chi_edu_school_val_panel8.Controls.Add(Me.subeme_chi_edu_college_val_det_btn8)
-        Me.subeme_chi_edu_school_val_panel8.Controls.Add(Me.subeme_chi_edu_college_val_label8)
-        Me.subeme_chi_edu_school_val_panel8.Controls.Add(Me.subeme_chi_edu_high_val_det_btn8)
-        Me.subeme_chi_edu_school_val_panel8.Controls.Add(Me.subeme_chi_edu_high_val_label8)
-        Me.subeme_chi_edu_school_val_panel8.Controls.Add(Me.subeme_chi_edu_mid_val_det_btn8)
-        Me.subeme_chi_edu_school_val_panel8.Controls.Add(Me.subeme_chi_edu_mid_val_label8)
-        Me.subeme_chi_edu_school_val_panel8.Controls.Add(Me.subeme_chi_edu_ele_val_det_btn8)
-        Me.subeme_chi_edu_school_val_panel8.Controls.Add(Me.subeme_chi_edu_ele_val_label8)
-        Me.subeme_chi_edu_school_val_panel8.Controls.Add(Me.subeme_chi_edu_kind_val_det_btn8)
-        Me.subeme_chi_edu_school_val_panel8.Controls.Add(Me.subeme_chi_edu_kind_val_label8)
-        Me.subeme_chi_edu_school_val_panel8.Controls.Add(Me.subeme_chi_edu_school_val_label8)
-        Me.subeme_chi_edu_school_val_panel8.Controls.Add(Me.subeme_chi_edu_all_val_label8)
-        Me.subeme_chi_edu_school_val_panel8.Controls.Add(Me.subeme_chi_edu_ele_school_val8)
-        Me.subeme_chi_edu_school_val_panel8.Controls.Add(Me.subeme_chi_edu_mid_school_val8)
-        Me.subeme_chi_edu_school_val_panel8.Controls.Add(Me.subeme_chi_edu_high_school_val8)
-        Me.subeme_chi_edu_school_val_panel8.Controls.Add(Me.subeme_chi_edu_school_test_val_btn8)
-        Me.subeme_chi_edu_school_val_panel8.Location = New System.Drawing.Point(3, 74)
-        Me.subeme_chi_edu_school_val_panel8.Name = "subeme_chi_edu_school_val_panel8"
-        Me.subeme_chi_edu_school_val_panel8.Size = New System.Drawing.Size(845, 46)
-        Me.subeme_chi_edu_school_val_panel8.TabIndex = 9
-        '
-        'subeme_chi_edu_college_school_val8
-        '
-        Me.subeme_chi_edu_college_school_val8.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_8BindingSource, "univ_school_val", True))
-        Me.subeme_chi_edu_college_school_val8.Location = New System.Drawing.Point(510, 19)
-        Me.subeme_chi_edu_college_school_val8.Name = "subeme_chi_edu_college_school_val8"
-        Me.subeme_chi_edu_college_school_val8.Size = New System.Drawing.Size(58, 19)
-        Me.subeme_chi_edu_college_school_val8.TabIndex = 0
-        '
-        'subeme_chi_edu_kind_school_val8
-        '
-        Me.subeme_chi_edu_kind_school_val8.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_8BindingSource, "kind_school_val", True))
-        Me.subeme_chi_edu_kind_school_val8.Location = New System.Drawing.Point(70, 19)
-        Me.subeme_chi_edu_kind_school_val8.Name = "subeme_chi_edu_kind_school_val8"
-        Me.subeme_chi_edu_kind_school_val8.Size = New System.Drawing.Size(58, 19)
-        Me.subeme_chi_edu_kind_school_val8.TabIndex = 1
-        '
-        'subeme_chi_edu_colleges_val_label8
-        '
-        Me.subeme_chi_edu_colleges_val_label8.AutoSize = True
-        Me.subeme_chi_edu_colleges_val_label8.Location = New System.Drawing.Point(620, 3)
-        Me.subeme_chi_edu_colleges_val_label8.Name = "subeme_chi_edu_colleges_val_label8"
-        Me.subeme_chi_edu_colleges_val_label8.Size = New System.Drawing.Size(100, 12)
-        Me.subeme_chi_edu_colleges_val_label8.TabIndex = 2
-        Me.subeme_chi_edu_colleges_val_label8.Text = "大学等"
-        '
-        'subeme_chi_edu_college_val_det_btn8
-        '
-        Me.subeme_chi_edu_college_val_det_btn8.Location = New System.Drawing.Point(570, 18)
-        Me.subeme_chi_edu_college_val_det_btn8.Name = "subeme_chi_edu_college_val_det_btn8"
-        Me.subeme_chi_edu_college_val_det_btn8.Size = New System.Drawing.Size(40, 21)
-        Me.subeme_chi_edu_college_val_det_btn8.TabIndex = 3
-        Me.subeme_chi_edu_college_val_det_btn8.Text = "詳細"
-        Me.subeme_chi_edu_college_val_det_btn8.UseVisualStyleBackColor = True
-        '
-        'subeme_chi_edu_college_val_label8
-        '
-        Me.subeme_chi_edu_college_val_label8.AutoSize = True
-        Me.subeme_chi_edu_college_val_label8.Location = New System.Drawing.Point(510, 3)
-        Me.subeme_chi_edu_college_val_label8.Name = "subeme_chi_edu_college_val_label8"
-        Me.subeme_chi_edu_college_val_label8.Size = New System.Drawing.Size(100, 12)
-        Me.subeme_chi_edu_college_val_label8.TabIndex = 4
-        Me.subeme_chi_edu_college_val_label8.Text = "大学"
-        '
-        'subeme_chi_edu_high_val_det_btn8
-        '
-        Me.subeme_chi_edu_high_val_det_btn8.Location = New System.Drawing.Point(460, 18)
-        Me.subeme_chi_edu_high_val_det_btn8.Name = "subeme_chi_edu_high_val_det_btn8"
-        Me.subeme_chi_edu_high_val_det_btn8.Size = New System.Drawing.Size(40, 21)
-        Me.subeme_chi_edu_high_val_det_btn8.TabIndex = 5
-        Me.subeme_chi_edu_high_val_det_btn8.Text = "詳細"
-        Me.subeme_chi_edu_high_val_det_btn8.UseVisualStyleBackColor = True
-        '
-        'subeme_chi_edu_high_val_label8
-        '
-        Me.subeme_chi_edu_high_val_label8.AutoSize = True
-        Me.subeme_chi_edu_high_val_label8.Location = New System.Drawing.Point(400, 3)
-        Me.subeme_chi_edu_high_val_label8.Name = "subeme_chi_edu_high_val_label8"
-        Me.subeme_chi_edu_high_val_label8.Size = New System.Drawing.Size(100, 12)
-        Me.subeme_chi_edu_high_val_label8.TabIndex = 6
-        Me.subeme_chi_edu_high_val_label8.Text = "高校"
-        '
-        'subeme_chi_edu_mid_val_det_btn8
-        '
-        Me.subeme_chi_edu_mid_val_det_btn8.Location = New System.Drawing.Point(350, 18)
-        Me.subeme_chi_edu_mid_val_det_btn8.Name = "subeme_chi_edu_mid_val_det_btn8"
-        Me.subeme_chi_edu_mid_val_det_btn8.Size = New System.Drawing.Size(40, 21)
-        Me.subeme_chi_edu_mid_val_det_btn8.TabIndex = 7
-        Me.subeme_chi_edu_mid_val_det_btn8.Text = "詳細"
-        Me.subeme_chi_edu_mid_val_det_btn8.UseVisualStyleBackColor = True
-        '
-        'subeme_chi_edu_mid_val_label8
-        '
-        Me.subeme_chi_edu_mid_val_label8.AutoSize = True
-        Me.subeme_chi_edu_mid_val_label8.Location = New System.Drawing.Point(290, 3)
-        Me.subeme_chi_edu_mid_val_label8.Name = "subeme_chi_edu_mid_val_label8"
-        Me.subeme_chi_edu_mid_val_label8.Size = New System.Drawing.Size(100, 12)
-        Me.subeme_chi_edu_mid_val_label8.TabIndex = 8
-        Me.subeme_chi_edu_mid_val_label8.Text = "中学校"
-        '
-        'subeme_chi_edu_ele_val_det_btn8
-        '
-        Me.subeme_chi_edu_ele_val_det_btn8.Location = New System.Drawing.Point(240, 18)
-        Me.subeme_chi_edu_ele_val_det_btn8.Name = "subeme_chi_edu_ele_val_det_btn8"
-        Me.subeme_chi_edu_ele_val_det_btn8.Size = New System.Drawing.Size(40, 21)
-        Me.subeme_chi_edu_ele_val_det_btn8.TabIndex = 9
-        Me.subeme_chi_edu_ele_val_det_btn8.Text = "詳細"
-        Me.subeme_chi_edu_ele_val_det_btn8.UseVisualStyleBackColor = True
-        '
-        'subeme_chi_edu_ele_val_label8
-        '
-        Me.subeme_chi_edu_ele_val_label8.AutoSize = True
-        Me.subeme_chi_edu_ele_val_label8.Location = New System.Drawing.Point(180, 3)
-        Me.subeme_chi_edu_ele_val_label8.Name = "subeme_chi_edu_ele_val_label8"
-        Me.subeme_chi_edu_ele_val_label8.Size = New System.Drawing.Size(100, 12)
-        Me.subeme_chi_edu_ele_val_label8.TabIndex = 10
-        Me.subeme_chi_edu_ele_val_label8.Text = "小学校"
-        '
-        'subeme_chi_edu_kind_val_det_btn8
-        '
-        Me.subeme_chi_edu_kind_val_det_btn8.Location = New System.Drawing.Point(130, 18)
-        Me.subeme_chi_edu_kind_val_det_btn8.Name = "subeme_chi_edu_kind_val_det_btn8"
-        Me.subeme_chi_edu_kind_val_det_btn8.Size = New System.Drawing.Size(40, 21)
-        Me.subeme_chi_edu_kind_val_det_btn8.TabIndex = 11
-        Me.subeme_chi_edu_kind_val_det_btn8.Text = "詳細"
-        Me.subeme_chi_edu_kind_val_det_btn8.UseVisualStyleBackColor = True
-        '
-        'subeme_chi_edu_kind_val_label8
-        '
-        Me.subeme_chi_edu_kind_val_label8.AutoSize = True
-        Me.subeme_chi_edu_kind_val_label8.Location = New System.Drawing.Point(70, 3)
-        Me.subeme_chi_edu_kind_val_label8.Name = "subeme_chi_edu_kind_val_label8"
-        Me.subeme_chi_edu_kind_val_label8.Size = New System.Drawing.Size(100, 12)
-        Me.subeme_chi_edu_kind_val_label8.TabIndex = 12
-        Me.subeme_chi_edu_kind_val_label8.Text = "幼稚園"
-        '
-        'subeme_chi_edu_school_val_label8
-        '
-        Me.subeme_chi_edu_school_val_label8.AutoSize = True
-        Me.subeme_chi_edu_school_val_label8.Location = New System.Drawing.Point(5, 24)
-        Me.subeme_chi_edu_school_val_label8.Name = "subeme_chi_edu_school_val_label8"
-        Me.subeme_chi_edu_school_val_label8.Size = New System.Drawing.Size(60, 12)
-        Me.subeme_chi_edu_school_val_label8.TabIndex = 13
-        Me.subeme_chi_edu_school_val_label8.Text = "教育費"
-        '
-        'subeme_chi_edu_all_val_label8
-        '
-        Me.subeme_chi_edu_all_val_label8.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_8BindingSource, "all_val", True))
-        Me.subeme_chi_edu_all_val_label8.Location = New System.Drawing.Point(3, 17)
-        Me.subeme_chi_edu_all_val_label8.Name = "subeme_chi_edu_all_val_label8"
-        Me.subeme_chi_edu_all_val_label8.Size = New System.Drawing.Size(80, 12)
-        Me.subeme_chi_edu_all_val_label8.TabIndex = 14
-        '
-        'subeme_chi_edu_ele_school_val8
-        '
-        Me.subeme_chi_edu_ele_school_val8.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_8BindingSource, "ele_school_val", True))
-        Me.subeme_chi_edu_ele_school_val8.Location = New System.Drawing.Point(180, 19)
-        Me.subeme_chi_edu_ele_school_val8.Name = "subeme_chi_edu_ele_school_val8"
-        Me.subeme_chi_edu_ele_school_val8.Size = New System.Drawing.Size(58, 19)
-        Me.subeme_chi_edu_ele_school_val8.TabIndex = 15
-        '
-        'subeme_chi_edu_mid_school_val8
-        '
-        Me.subeme_chi_edu_mid_school_val8.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_8BindingSource, "mid_school_val", True))
-        Me.subeme_chi_edu_mid_school_val8.Location = New System.Drawing.Point(290, 19)
-        Me.subeme_chi_edu_mid_school_val8.Name = "subeme_chi_edu_mid_school_val8"
-        Me.subeme_chi_edu_mid_school_val8.Size = New System.Drawing.Size(58, 19)
-        Me.subeme_chi_edu_mid_school_val8.TabIndex = 16
-        '
-        'subeme_chi_edu_high_school_val8
-        '
-        Me.subeme_chi_edu_high_school_val8.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_8BindingSource, "high_school_val", True))
-        Me.subeme_chi_edu_high_school_val8.Location = New System.Drawing.Point(400, 19)
-        Me.subeme_chi_edu_high_school_val8.Name = "subeme_chi_edu_high_school_val8"
-        Me.subeme_chi_edu_high_school_val8.Size = New System.Drawing.Size(58, 19)
-        Me.subeme_chi_edu_high_school_val8.TabIndex = 17
-        '
-        'subeme_chi_edu_school_test_val_btn8
-        '
-        Me.subeme_chi_edu_school_test_val_btn8.Location = New System.Drawing.Point(620, 17)
-        Me.subeme_chi_edu_school_test_val_btn8.Name = "subeme_chi_edu_school_test_val_btn8"
-        Me.subeme_chi_edu_school_test_val_btn8.Size = New System.Drawing.Size(100, 23)
-        Me.subeme_chi_edu_school_test_val_btn8.TabIndex = 18
-        Me.subeme_chi_edu_school_test_val_btn8.Text = "教育費参考資料"
-        Me.subeme_chi_edu_school_test_val_btn8.UseVisualStyleBackColor = True
-        '
-        'subeme_chi_edu_school_type_panel8
-        '
-        Me.subeme_chi_edu_school_type_panel8.Controls.Add(Me.subeme_chi_edu_area_mno8)
-        Me.subeme_chi_edu_school_type_panel8.Controls.Add(Me.subeme_chi_edu_area_label8)
-        Me.subeme_chi_edu_school_type_panel8.Controls.Add(Me.subeme_chi_edu_study_mno8)
-        Me.subeme_chi_edu_school_type_panel8.Controls.Add(Me.subeme_chi_edu_colleges_label8)
-        Me.subeme_chi_edu_school_type_panel8.Controls.Add(Me.subeme_chi_edu_college_mno8)
-        Me.subeme_chi_edu_school_type_panel8.Controls.Add(Me.subeme_chi_edu_high_school_mno8)
-        Me.subeme_chi_edu_school_type_panel8.Controls.Add(Me.subeme_chi_edu_mid_school_mno8)
-        Me.subeme_chi_edu_school_type_panel8.Controls.Add(Me.subeme_chi_edu_ele_school_mno8)
-        Me.subeme_chi_edu_school_type_panel8.Controls.Add(Me.subeme_chi_edu_kind_school_mno8)
-        Me.subeme_chi_edu_school_type_panel8.Controls.Add(Me.subeme_chi_edu_school_type_label8)
-        Me.subeme_chi_edu_school_type_panel8.Controls.Add(Me.subeme_chi_edu_college_label8)
-        Me.subeme_chi_edu_school_type_panel8.Controls.Add(Me.subeme_chi_edu_high_school_label8)
-        Me.subeme_chi_edu_school_type_panel8.Controls.Add(Me.subeme_chi_edu_mid_school_label8)
-        Me.subeme_chi_edu_school_type_panel8.Controls.Add(Me.subeme_chi_edu_ele_school_label8)
-        Me.subeme_chi_edu_school_type_panel8.Controls.Add(Me.subeme_chi_edu_kind_school_label8)
-        Me.subeme_chi_edu_school_type_panel8.Location = New System.Drawing.Point(3, 26)
-        Me.subeme_chi_edu_school_type_panel8.Name = "subeme_chi_edu_school_type_panel8"
-        Me.subeme_chi_edu_school_type_panel8.Size = New System.Drawing.Size(941, 46)
-        Me.subeme_chi_edu_school_type_panel8.TabIndex = 10
-        '
-        'subeme_chi_edu_area_mno8
-        '
-        Me.subeme_chi_edu_area_mno8.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl2_8BindingSource, "area_mno", True))
-        Me.subeme_chi_edu_area_mno8.DataSource = Me.Areamst72BindingSource
-        Me.subeme_chi_edu_area_mno8.DisplayMember = "area_name"
-        Me.subeme_chi_edu_area_mno8.FormattingEnabled = True
-        Me.subeme_chi_edu_area_mno8.Location = New System.Drawing.Point(730, 19)
-        Me.subeme_chi_edu_area_mno8.Name = "subeme_chi_edu_area_mno8"
-        Me.subeme_chi_edu_area_mno8.Size = New System.Drawing.Size(100, 20)
-        Me.subeme_chi_edu_area_mno8.TabIndex = 0
-        Me.subeme_chi_edu_area_mno8.ValueMember = "area_name"
-        '
-        'subeme_chi_edu_area_label8
-        '
-        Me.subeme_chi_edu_area_label8.AutoSize = True
-        Me.subeme_chi_edu_area_label8.Location = New System.Drawing.Point(730, 3)
-        Me.subeme_chi_edu_area_label8.Name = "subeme_chi_edu_area_label8"
-        Me.subeme_chi_edu_area_label8.Size = New System.Drawing.Size(100, 12)
-        Me.subeme_chi_edu_area_label8.TabIndex = 1
-        Me.subeme_chi_edu_area_label8.Text = "住まい"
-        '
-        'subeme_chi_edu_study_mno8
-        '
-        Me.subeme_chi_edu_study_mno8.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl2_8BindingSource, "study_mno", True))
-        Me.subeme_chi_edu_study_mno8.DataSource = Me.Studymst72BindingSource
-        Me.subeme_chi_edu_study_mno8.DisplayMember = "study_name"
-        Me.subeme_chi_edu_study_mno8.FormattingEnabled = True
-        Me.subeme_chi_edu_study_mno8.Location = New System.Drawing.Point(620, 19)
-        Me.subeme_chi_edu_study_mno8.Name = "subeme_chi_edu_study_mno8"
-        Me.subeme_chi_edu_study_mno8.Size = New System.Drawing.Size(100, 20)
-        Me.subeme_chi_edu_study_mno8.TabIndex = 2
-        Me.subeme_chi_edu_study_mno8.ValueMember = "study_name"
-        '
-        'subeme_chi_edu_colleges_label8
-        '
-        Me.subeme_chi_edu_colleges_label8.AutoSize = True
-        Me.subeme_chi_edu_colleges_label8.Location = New System.Drawing.Point(620, 3)
-        Me.subeme_chi_edu_colleges_label8.Name = "subeme_chi_edu_colleges_label8"
-        Me.subeme_chi_edu_colleges_label8.Size = New System.Drawing.Size(100, 12)
-        Me.subeme_chi_edu_colleges_label8.TabIndex = 3
-        Me.subeme_chi_edu_colleges_label8.Text = "学部"
-        '
-        'subeme_chi_edu_college_mno8
-        '
-        Me.subeme_chi_edu_college_mno8.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl2_8BindingSource, "collenge_mno", True))
-        Me.subeme_chi_edu_college_mno8.DataSource = Me.Collengemst72BindingSource
-        Me.subeme_chi_edu_college_mno8.DisplayMember = "collenge_name"
-        Me.subeme_chi_edu_college_mno8.FormattingEnabled = True
-        Me.subeme_chi_edu_college_mno8.Location = New System.Drawing.Point(510, 19)
-        Me.subeme_chi_edu_college_mno8.Name = "subeme_chi_edu_college_mno8"
-        Me.subeme_chi_edu_college_mno8.Size = New System.Drawing.Size(100, 20)
-        Me.subeme_chi_edu_college_mno8.TabIndex = 4
-        Me.subeme_chi_edu_college_mno8.ValueMember = "collenge_name"
-        '
-        'subeme_chi_edu_high_school_mno8
-        '
-        Me.subeme_chi_edu_high_school_mno8.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl2_8BindingSource, "high_school_mno", True))
-        Me.subeme_chi_edu_high_school_mno8.DataSource = Me.Schoolmstse7BindingSource
-        Me.subeme_chi_edu_high_school_mno8.DisplayMember = "school_name"
-        Me.subeme_chi_edu_high_school_mno8.FormattingEnabled = True
-        Me.subeme_chi_edu_high_school_mno8.Location = New System.Drawing.Point(400, 19)
-        Me.subeme_chi_edu_high_school_mno8.Name = "subeme_chi_edu_high_school_mno8"
-        Me.subeme_chi_edu_high_school_mno8.Size = New System.Drawing.Size(100, 20)
-        Me.subeme_chi_edu_high_school_mno8.TabIndex = 5
-        Me.subeme_chi_edu_high_school_mno8.ValueMember = "school_name"
-        '
-        'subeme_chi_edu_mid_school_mno8
-        '
-        Me.subeme_chi_edu_mid_school_mno8.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl2_8BindingSource, "mid_school_mno", True))
-        Me.subeme_chi_edu_mid_school_mno8.DataSource = Me.Schoolmstse71BindingSource
-        Me.subeme_chi_edu_mid_school_mno8.DisplayMember = "school_name"
-        Me.subeme_chi_edu_mid_school_mno8.FormattingEnabled = True
-        Me.subeme_chi_edu_mid_school_mno8.Location = New System.Drawing.Point(290, 19)
-        Me.subeme_chi_edu_mid_school_mno8.Name = "subeme_chi_edu_mid_school_mno8"
-        Me.subeme_chi_edu_mid_school_mno8.Size = New System.Drawing.Size(100, 20)
-        Me.subeme_chi_edu_mid_school_mno8.TabIndex = 6
-        Me.subeme_chi_edu_mid_school_mno8.ValueMember = "school_name"
-        '
-        'subeme_chi_edu_ele_school_mno8
-        '
-        Me.subeme_chi_edu_ele_school_mno8.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl2_8BindingSource, "ele_school_mno", True))
-        Me.subeme_chi_edu_ele_school_mno8.DataSource = Me.Schoolmstse72BindingSource
-        Me.subeme_chi_edu_ele_school_mno8.DisplayMember = "school_name"
-        Me.subeme_chi_edu_ele_school_mno8.FormattingEnabled = True
-        Me.subeme_chi_edu_ele_school_mno8.Location = New System.Drawing.Point(180, 19)
-        Me.subeme_chi_edu_ele_school_mno8.Name = "subeme_chi_edu_ele_school_mno8"
-        Me.subeme_chi_edu_ele_school_mno8.Size = New System.Drawing.Size(100, 20)
-        Me.subeme_chi_edu_ele_school_mno8.TabIndex = 7
-        Me.subeme_chi_edu_ele_school_mno8.ValueMember = "school_name"
-        '
-        'subeme_chi_edu_kind_school_mno8
-        '
-        Me.subeme_chi_edu_kind_school_mno8.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl2_8BindingSource, "kind_school_mno", True))
-        Me.subeme_chi_edu_kind_school_mno8.DataSource = Me.Schoolmstse73BindingSource
-        Me.subeme_chi_edu_kind_school_mno8.DisplayMember = "school_name"
-        Me.subeme_chi_edu_kind_school_mno8.FormattingEnabled = True
-        Me.subeme_chi_edu_kind_school_mno8.Location = New System.Drawing.Point(70, 19)
-        Me.subeme_chi_edu_kind_school_mno8.Name = "subeme_chi_edu_kind_school_mno8"
-        Me.subeme_chi_edu_kind_school_mno8.Size = New System.Drawing.Size(100, 20)
-        Me.subeme_chi_edu_kind_school_mno8.TabIndex = 8
-        Me.subeme_chi_edu_kind_school_mno8.ValueMember = "school_name"
-        '
-        'subeme_chi_edu_school_type_label8
-        '
-        Me.subeme_chi_edu_school_type_label8.AutoSize = True
-        Me.subeme_chi_edu_school_type_label8.Location = New System.Drawing.Point(5, 24)
-        Me.subeme_chi_edu_school_type_label8.Name = "subeme_chi_edu_school_type_label8"
-        Me.subeme_chi_edu_school_type_label8.Size = New System.Drawing.Size(60, 12)
-        Me.subeme_chi_edu_school_type_label8.TabIndex = 9
-        Me.subeme_chi_edu_school_type_label8.Text = "学校種別"
-        '
-        'subeme_chi_edu_college_label8
-        '
-        Me.subeme_chi_edu_college_label8.AutoSize = True
-        Me.subeme_chi_edu_college_label8.Location = New System.Drawing.Point(510, 3)
-        Me.subeme_chi_edu_college_label8.Name = "subeme_chi_edu_college_label8"
-        Me.subeme_chi_edu_college_label8.Size = New System.Drawing.Size(100, 12)
-        Me.subeme_chi_edu_college_label8.TabIndex = 10
-        Me.subeme_chi_edu_college_label8.Text = "大学"
-        '
-        'subeme_chi_edu_high_school_label8
-        '
-        Me.subeme_chi_edu_high_school_label8.AutoSize = True
-        Me.subeme_chi_edu_high_school_label8.Location = New System.Drawing.Point(400, 3)
-        Me.subeme_chi_edu_high_school_label8.Name = "subeme_chi_edu_high_school_label8"
-        Me.subeme_chi_edu_high_school_label8.Size = New System.Drawing.Size(100, 12)
-        Me.subeme_chi_edu_high_school_label8.TabIndex = 11
-        Me.subeme_chi_edu_high_school_label8.Text = "高校"
-        '
-        'subeme_chi_edu_mid_school_label8
-        '
-        Me.subeme_chi_edu_mid_school_label8.AutoSize = True
-        Me.subeme_chi_edu_mid_school_label8.Location = New System.Drawing.Point(290, 3)
-        Me.subeme_chi_edu_mid_school_label8.Name = "subeme_chi_edu_mid_school_label8"
-        Me.subeme_chi_edu_mid_school_label8.Size = New System.Drawing.Size(100, 12)
-        Me.subeme_chi_edu_mid_school_label8.TabIndex = 12
-        Me.subeme_chi_edu_mid_school_label8.Text = "中学校"
-        '
-        'subeme_chi_edu_ele_school_label8
-        '
-        Me.subeme_chi_edu_ele_school_label8.AutoSize = True
-        Me.subeme_chi_edu_ele_school_label8.Location = New System.Drawing.Point(180, 3)
-        Me.subeme_chi_edu_ele_school_label8.Name = "subeme_chi_edu_ele_school_label8"
-        Me.subeme_chi_edu_ele_school_label8.Size = New System.Drawing.Size(100, 12)
-        Me.subeme_chi_edu_ele_school_label8.TabIndex = 13
-        Me.subeme_chi_edu_ele_school_label8.Text = "小学校"
-        '
-        'subeme_chi_edu_kind_school_label8
-        '
-        Me.subeme_chi_edu_kind_school_label8.AutoSize = True
-        Me.subeme_chi_edu_kind_school_label8.Location = New System.Drawing.Point(70, 3)
-        Me.subeme_chi_edu_kind_school_label8.Name = "subeme_chi_edu_kind_school_label8"
-        Me.subeme_chi_edu_kind_school_label8.Size = New System.Drawing.Size(100, 12)
-        Me.subeme_chi_edu_kind_school_label8.TabIndex = 14
-        Me.subeme_chi_edu_kind_school_label8.Text = "幼稚園"
-        '
-        'subeme_chi_edu_all_val_panel8
-        '
-        Me.subeme_chi_edu_all_val_panel8.Controls.Add(Me.subeme_chi_edu_all_vals_label8)
-        Me.subeme_chi_edu_all_val_panel8.Controls.Add(Me.subeme_chi_edu_all_upval_label8)
-        Me.subeme_chi_edu_all_val_panel8.Location = New System.Drawing.Point(851, 74)
-        Me.subeme_chi_edu_all_val_panel8.Name = "subeme_chi_edu_all_val_panel8"
-        Me.subeme_chi_edu_all_val_panel8.Size = New System.Drawing.Size(91, 46)
-        Me.subeme_chi_edu_all_val_panel8.TabIndex = 11
-        '
-        'subeme_chi_edu_all_vals_label8
-        '
-        Me.subeme_chi_edu_all_vals_label8.AutoSize = True
-        Me.subeme_chi_edu_all_vals_label8.Location = New System.Drawing.Point(3, 3)
-        Me.subeme_chi_edu_all_vals_label8.Name = "subeme_chi_edu_all_vals_label8"
-        Me.subeme_chi_edu_all_vals_label8.Size = New System.Drawing.Size(60, 12)
-        Me.subeme_chi_edu_all_vals_label8.TabIndex = 0
-        Me.subeme_chi_edu_all_vals_label8.Text = "合計金額"
-        '
-        'subeme_chi_edu_all_upval_label8
-        '
-        Me.subeme_chi_edu_all_upval_label8.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_8BindingSource, "upall_val", True))
-        Me.subeme_chi_edu_all_upval_label8.Location = New System.Drawing.Point(3, 30)
-        Me.subeme_chi_edu_all_upval_label8.Name = "subeme_chi_edu_all_upval_label8"
-        Me.subeme_chi_edu_all_upval_label8.Size = New System.Drawing.Size(80, 12)
-        Me.subeme_chi_edu_all_upval_label8.TabIndex = 1
-        '
-        'subeme_chi_edu7
-        '
-        Me.subeme_chi_edu7.Controls.Add(Me.subeme_chi_edu_grade_label7)
-        Me.subeme_chi_edu7.Controls.Add(Me.subeme_chi_edu_year_label7)
-        Me.subeme_chi_edu7.Controls.Add(Me.subeme_chi_edu_year_text7)
-        Me.subeme_chi_edu7.Controls.Add(Me.subeme_chi_edu_status_label7)
-        Me.subeme_chi_edu7.Controls.Add(Me.subeme_chi_edu_status_combo7)
-        Me.subeme_chi_edu7.Controls.Add(Me.subeme_chi_edu_fs_age_label7)
-        Me.subeme_chi_edu7.Controls.Add(Me.subeme_chi_edu_age_label7)
-        Me.subeme_chi_edu7.Controls.Add(Me.subeme_chi_edu_fsno_label7)
-        Me.subeme_chi_edu7.Controls.Add(Me.subeme_chi_edu_fsno_text7)
-        Me.subeme_chi_edu7.Controls.Add(Me.subeme_chi_edu_school_val_panel7)
-        Me.subeme_chi_edu7.Controls.Add(Me.subeme_chi_edu_school_type_panel7)
-        Me.subeme_chi_edu7.Controls.Add(Me.subeme_chi_edu_all_val_panel7)
-        Me.subeme_chi_edu7.Location = New System.Drawing.Point(6, 166)
-        Me.subeme_chi_edu7.Name = "subeme_chi_edu7"
-        Me.subeme_chi_edu7.Size = New System.Drawing.Size(951, 124)
-        Me.subeme_chi_edu7.TabIndex = 3
-        '
-        'subeme_chi_edu_grade_label7
-        '
-        Me.subeme_chi_edu_grade_label7.AutoSize = True
-        Me.subeme_chi_edu_grade_label7.Location = New System.Drawing.Point(413, 8)
-        Me.subeme_chi_edu_grade_label7.Name = "subeme_chi_edu_grade_label7"
-        Me.subeme_chi_edu_grade_label7.Size = New System.Drawing.Size(30, 12)
-        Me.subeme_chi_edu_grade_label7.TabIndex = 0
-        Me.subeme_chi_edu_grade_label7.Text = "年生"
-        '
-        'subeme_chi_edu_year_label7
-        '
-        Me.subeme_chi_edu_year_label7.AutoSize = True
-        Me.subeme_chi_edu_year_label7.Location = New System.Drawing.Point(351, 8)
-        Me.subeme_chi_edu_year_label7.Name = "subeme_chi_edu_year_label7"
-        Me.subeme_chi_edu_year_label7.Size = New System.Drawing.Size(30, 12)
-        Me.subeme_chi_edu_year_label7.TabIndex = 1
-        Me.subeme_chi_edu_year_label7.Text = "学年"
-        '
-        'subeme_chi_edu_year_text7
-        '
-        Me.subeme_chi_edu_year_text7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_7BindingSource, "sch_status_grade", True))
-        Me.subeme_chi_edu_year_text7.Location = New System.Drawing.Point(387, 8)
-        Me.subeme_chi_edu_year_text7.Name = "subeme_chi_edu_year_text7"
-        Me.subeme_chi_edu_year_text7.Size = New System.Drawing.Size(20, 12)
-        Me.subeme_chi_edu_year_text7.TabIndex = 2
-        '
-        'subeme_chi_edu_status_label7
-        '
-        Me.subeme_chi_edu_status_label7.AutoSize = True
-        Me.subeme_chi_edu_status_label7.Location = New System.Drawing.Point(229, 8)
-        Me.subeme_chi_edu_status_label7.Name = "subeme_chi_edu_status_label7"
-        Me.subeme_chi_edu_status_label7.Size = New System.Drawing.Size(50, 12)
-        Me.subeme_chi_edu_status_label7.TabIndex = 3
-        Me.subeme_chi_edu_status_label7.Text = "就学状況"
-        '
-        'subeme_chi_edu_status_combo7
-        '
-        Me.subeme_chi_edu_status_combo7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_7BindingSource, "sch_status_mno", True))
-        Me.subeme_chi_edu_status_combo7.Location = New System.Drawing.Point(285, 8)
-        Me.subeme_chi_edu_status_combo7.Name = "subeme_chi_edu_status_combo7"
-        Me.subeme_chi_edu_status_combo7.Size = New System.Drawing.Size(60, 12)
-        Me.subeme_chi_edu_status_combo7.TabIndex = 4
-        '
-        'subeme_chi_edu_fs_age_label7
-        '
-        Me.subeme_chi_edu_fs_age_label7.AutoSize = True
-        Me.subeme_chi_edu_fs_age_label7.Location = New System.Drawing.Point(183, 8)
-        Me.subeme_chi_edu_fs_age_label7.Name = "subeme_chi_edu_fs_age_label7"
-        Me.subeme_chi_edu_fs_age_label7.Size = New System.Drawing.Size(40, 12)
-        Me.subeme_chi_edu_fs_age_label7.TabIndex = 5
-        '
-        'subeme_chi_edu_age_label7
-        '
-        Me.subeme_chi_edu_age_label7.AutoSize = True
-        Me.subeme_chi_edu_age_label7.Location = New System.Drawing.Point(147, 8)
-        Me.subeme_chi_edu_age_label7.Name = "subeme_chi_edu_age_label7"
-        Me.subeme_chi_edu_age_label7.Size = New System.Drawing.Size(30, 12)
-        Me.subeme_chi_edu_age_label7.TabIndex = 6
-        Me.subeme_chi_edu_age_label7.Text = "年齢"
-        '
-        'subeme_chi_edu_fsno_label7
-        '
-        Me.subeme_chi_edu_fsno_label7.AutoSize = True
-        Me.subeme_chi_edu_fsno_label7.Location = New System.Drawing.Point(5, 8)
-        Me.subeme_chi_edu_fsno_label7.Name = "subeme_chi_edu_fsno_label7"
-        Me.subeme_chi_edu_fsno_label7.Size = New System.Drawing.Size(40, 12)
-        Me.subeme_chi_edu_fsno_label7.TabIndex = 7
-        Me.subeme_chi_edu_fsno_label7.Text = "お子様"
-        '
-        'subeme_chi_edu_fsno_text7
-        '
-        Me.subeme_chi_edu_fsno_text7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_7BindingSource, "child_edu_fs_no", True))
-        Me.subeme_chi_edu_fsno_text7.Location = New System.Drawing.Point(51, 8)
-        Me.subeme_chi_edu_fsno_text7.Name = "subeme_chi_edu_fsno_text7"
-        Me.subeme_chi_edu_fsno_text7.Size = New System.Drawing.Size(90, 12)
-        Me.subeme_chi_edu_fsno_text7.TabIndex = 8
-        '
-        'subeme_chi_edu_school_val_panel7
-        '
-        Me.subeme_chi_edu_school_val_panel7.Controls.Add(Me.subeme_chi_edu_kind_school_val7)
-        Me.subeme_chi_edu_school_val_panel7.Controls.Add(Me.subeme_chi_edu_colleges_val_label7)
-        Me.subeme_chi_edu_school_val_panel7.Controls.Add(Me.subeme_chi_edu_college_val_det_btn7)
-        Me.subeme_chi_edu_school_val_panel7.Controls.Add(Me.subeme_chi_edu_college_val_label7)
-        Me.subeme_chi_edu_school_val_panel7.Controls.Add(Me.subeme_chi_edu_high_val_det_btn7)
-        Me.subeme_chi_edu_school_val_panel7.Controls.Add(Me.subeme_chi_edu_high_val_label7)
-        Me.subeme_chi_edu_school_val_panel7.Controls.Add(Me.subeme_chi_edu_mid_val_det_btn7)
-        Me.subeme_chi_edu_school_val_panel7.Controls.Add(Me.subeme_chi_edu_mid_val_label7)
-        Me.subeme_chi_edu_school_val_panel7.Controls.Add(Me.subeme_chi_edu_ele_val_det_btn7)
-        Me.subeme_chi_edu_school_val_panel7.Controls.Add(Me.subeme_chi_edu_ele_val_label7)
-        Me.subeme_chi_edu_school_val_panel7.Controls.Add(Me.subeme_chi_edu_kind_val_det_btn7)
-        Me.subeme_chi_edu_school_val_panel7.Controls.Add(Me.subeme_chi_edu_kind_val_label7)
-        Me.subeme_chi_edu_school_val_panel7.Controls.Add(Me.subeme_chi_edu_school_val_label7)
-        Me.subeme_chi_edu_school_val_panel7.Controls.Add(Me.subeme_chi_edu_all_val_label7)
-        Me.subeme_chi_edu_school_val_panel7.Controls.Add(Me.subeme_chi_edu_ele_school_val7)
-        Me.subeme_chi_edu_school_val_panel7.Controls.Add(Me.subeme_chi_edu_mid_school_val7)
-        Me.subeme_chi_edu_school_val_panel7.Controls.Add(Me.subeme_chi_edu_high_school_val7)
-        Me.subeme_chi_edu_school_val_panel7.Controls.Add(Me.subeme_chi_edu_college_school_val7)
-        Me.subeme_chi_edu_school_val_panel7.Controls.Add(Me.subeme_chi_edu_school_test_val_btn7)
-        Me.subeme_chi_edu_school_val_panel7.Location = New System.Drawing.Point(3, 74)
-        Me.subeme_chi_edu_school_val_panel7.Name = "subeme_chi_edu_school_val_panel7"
-        Me.subeme_chi_edu_school_val_panel7.Size = New System.Drawing.Size(845, 46)
-        Me.subeme_chi_edu_school_val_panel7.TabIndex = 9
-        '
-        'subeme_chi_edu_kind_school_val7
-        '
-        Me.subeme_chi_edu_kind_school_val7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_7BindingSource, "kind_school_val", True))
-        Me.subeme_chi_edu_kind_school_val7.Location = New System.Drawing.Point(70, 19)
-        Me.subeme_chi_edu_kind_school_val7.Name = "subeme_chi_edu_kind_school_val7"
-        Me.subeme_chi_edu_kind_school_val7.Size = New System.Drawing.Size(58, 19)
-        Me.subeme_chi_edu_kind_school_val7.TabIndex = 0
-        '
-        'subeme_chi_edu_colleges_val_label7
-        '
-        Me.subeme_chi_edu_colleges_val_label7.AutoSize = True
-        Me.subeme_chi_edu_colleges_val_label7.Location = New System.Drawing.Point(620, 3)
-        Me.subeme_chi_edu_colleges_val_label7.Name = "subeme_chi_edu_colleges_val_label7"
-        Me.subeme_chi_edu_colleges_val_label7.Size = New System.Drawing.Size(100, 12)
-        Me.subeme_chi_edu_colleges_val_label7.TabIndex = 1
-        Me.subeme_chi_edu_colleges_val_label7.Text = "大学等"
-        '
-        'subeme_chi_edu_college_val_det_btn7
-        '
-        Me.subeme_chi_edu_college_val_det_btn7.Location = New System.Drawing.Point(570, 18)
-        Me.subeme_chi_edu_college_val_det_btn7.Name = "subeme_chi_edu_college_val_det_btn7"
-        Me.subeme_chi_edu_college_val_det_btn7.Size = New System.Drawing.Size(40, 21)
-        Me.subeme_chi_edu_college_val_det_btn7.TabIndex = 2
-        Me.subeme_chi_edu_college_val_det_btn7.Text = "詳細"
-        Me.subeme_chi_edu_college_val_det_btn7.UseVisualStyleBackColor = True
-        '
-        'subeme_chi_edu_college_val_label7
-        '
-        Me.subeme_chi_edu_college_val_label7.AutoSize = True
-        Me.subeme_chi_edu_college_val_label7.Location = New System.Drawing.Point(510, 3)
-        Me.subeme_chi_edu_college_val_label7.Name = "subeme_chi_edu_college_val_label7"
-        Me.subeme_chi_edu_college_val_label7.Size = New System.Drawing.Size(100, 12)
-        Me.subeme_chi_edu_college_val_label7.TabIndex = 3
-        Me.subeme_chi_edu_college_val_label7.Text = "大学"
-        '
-        'subeme_chi_edu_high_val_det_btn7
-        '
-        Me.subeme_chi_edu_high_val_det_btn7.Location = New System.Drawing.Point(460, 18)
-        Me.subeme_chi_edu_high_val_det_btn7.Name = "subeme_chi_edu_high_val_det_btn7"
-        Me.subeme_chi_edu_high_val_det_btn7.Size = New System.Drawing.Size(40, 21)
-        Me.subeme_chi_edu_high_val_det_btn7.TabIndex = 4
-        Me.subeme_chi_edu_high_val_det_btn7.Text = "詳細"
-        Me.subeme_chi_edu_high_val_det_btn7.UseVisualStyleBackColor = True
-        '
-        'subeme_chi_edu_high_val_label7
-        '
-        Me.subeme_chi_edu_high_val_label7.AutoSize = True
-        Me.subeme_chi_edu_high_val_label7.Location = New System.Drawing.Point(400, 3)
-        Me.subeme_chi_edu_high_val_label7.Name = "subeme_chi_edu_high_val_label7"
-        Me.subeme_chi_edu_high_val_label7.Size = New System.Drawing.Size(100, 12)
-        Me.subeme_chi_edu_high_val_label7.TabIndex = 5
-        Me.subeme_chi_edu_high_val_label7.Text = "高校"
-        '
-        'subeme_chi_edu_mid_val_det_btn7
-        '
-        Me.subeme_chi_edu_mid_val_det_btn7.Location = New System.Drawing.Point(350, 18)
-        Me.subeme_chi_edu_mid_val_det_btn7.Name = "subeme_chi_edu_mid_val_det_btn7"
-        Me.subeme_chi_edu_mid_val_det_btn7.Size = New System.Drawing.Size(40, 21)
-        Me.subeme_chi_edu_mid_val_det_btn7.TabIndex = 6
-        Me.subeme_chi_edu_mid_val_det_btn7.Text = "詳細"
-        Me.subeme_chi_edu_mid_val_det_btn7.UseVisualStyleBackColor = True
-        '
-        'subeme_chi_edu_mid_val_label7
-        '
-        Me.subeme_chi_edu_mid_val_label7.AutoSize = True
-        Me.subeme_chi_edu_mid_val_label7.Location = New System.Drawing.Point(290, 3)
-        Me.subeme_chi_edu_mid_val_label7.Name = "subeme_chi_edu_mid_val_label7"
-        Me.subeme_chi_edu_mid_val_label7.Size = New System.Drawing.Size(100, 12)
-        Me.subeme_chi_edu_mid_val_label7.TabIndex = 7
-        Me.subeme_chi_edu_mid_val_label7.Text = "中学校"
-        '
-        'subeme_chi_edu_ele_val_det_btn7
-        '
-        Me.subeme_chi_edu_ele_val_det_btn7.Location = New System.Drawing.Point(240, 18)
-        Me.subeme_chi_edu_ele_val_det_btn7.Name = "subeme_chi_edu_ele_val_det_btn7"
-        Me.subeme_chi_edu_ele_val_det_btn7.Size = New System.Drawing.Size(40, 21)
-        Me.subeme_chi_edu_ele_val_det_btn7.TabIndex = 8
-        Me.subeme_chi_edu_ele_val_det_btn7.Text = "詳細"
-        Me.subeme_chi_edu_ele_val_det_btn7.UseVisualStyleBackColor = True
-        '
-        'subeme_chi_edu_ele_val_label7
-        '
-        Me.subeme_chi_edu_ele_val_label7.AutoSize = True
-        Me.subeme_chi_edu_ele_val_label7.Location = New System.Drawing.Point(180, 3)
-        Me.subeme_chi_edu_ele_val_label7.Name = "subeme_chi_edu_ele_val_label7"
-        Me.subeme_chi_edu_ele_val_label7.Size = New System.Drawing.Size(100, 12)
-        Me.subeme_chi_edu_ele_val_label7.TabIndex = 9
-        Me.subeme_chi_edu_ele_val_label7.Text = "小学校"
-        '
-        'subeme_chi_edu_kind_val_det_btn7
-        '
-        Me.subeme_chi_edu_kind_val_det_btn7.Location = New System.Drawing.Point(130, 18)
-        Me.subeme_chi_edu_kind_val_det_btn7.Name = "subeme_chi_edu_kind_val_det_btn7"
-        Me.subeme_chi_edu_kind_val_det_btn7.Size = New System.Drawing.Size(40, 21)
-        Me.subeme_chi_edu_kind_val_det_btn7.TabIndex = 10
-        Me.subeme_chi_edu_kind_val_det_btn7.Text = "詳細"
-        Me.subeme_chi_edu_kind_val_det_btn7.UseVisualStyleBackColor = True
-        '
-        'subeme_chi_edu_kind_val_label7
-        '
-        Me.subeme_chi_edu_kind_val_label7.AutoSize = True
-        Me.subeme_chi_edu_kind_val_label7.Location = New System.Drawing.Point(70, 3)
-        Me.subeme_chi_edu_kind_val_label7.Name = "subeme_chi_edu_kind_val_label7"
-        Me.subeme_chi_edu_kind_val_label7.Size = New System.Drawing.Size(100, 12)
-        Me.subeme_chi_edu_kind_val_label7.TabIndex = 11
-        Me.subeme_chi_edu_kind_val_label7.Text = "幼稚園"
-        '
-        'subeme_chi_edu_school_val_label7
-        '
-        Me.subeme_chi_edu_school_val_label7.AutoSize = True
-        Me.subeme_chi_edu_school_val_label7.Location = New System.Drawing.Point(5, 24)
-        Me.subeme_chi_edu_school_val_label7.Name = "subeme_chi_edu_school_val_label7"
-        Me.subeme_chi_edu_school_val_label7.Size = New System.Drawing.Size(60, 12)
-        Me.subeme_chi_edu_school_val_label7.TabIndex = 12
-        Me.subeme_chi_edu_school_val_label7.Text = "教育費"
-        '
-        'subeme_chi_edu_all_val_label7
-        '
-        Me.subeme_chi_edu_all_val_label7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_7BindingSource, "all_val", True))
-        Me.subeme_chi_edu_all_val_label7.Location = New System.Drawing.Point(3, 17)
-        Me.subeme_chi_edu_all_val_label7.Name = "subeme_chi_edu_all_val_label7"
-        Me.subeme_chi_edu_all_val_label7.Size = New System.Drawing.Size(80, 12)
-        Me.subeme_chi_edu_all_val_label7.TabIndex = 13
-        '
-        'subeme_chi_edu_ele_school_val7
-        '
-        Me.subeme_chi_edu_ele_school_val7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_7BindingSource, "ele_school_val", True))
-        Me.subeme_chi_edu_ele_school_val7.Location = New System.Drawing.Point(180, 19)
-        Me.subeme_chi_edu_ele_school_val7.Name = "subeme_chi_edu_ele_school_val7"
-        Me.subeme_chi_edu_ele_school_val7.Size = New System.Drawing.Size(58, 19)
-        Me.subeme_chi_edu_ele_school_val7.TabIndex = 14
-        '
-        'subeme_chi_edu_mid_school_val7
-        '
-        Me.subeme_chi_edu_mid_school_val7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_7BindingSource, "mid_school_val", True))
-        Me.subeme_chi_edu_mid_school_val7.Location = New System.Drawing.Point(290, 19)
-        Me.subeme_chi_edu_mid_school_val7.Name = "subeme_chi_edu_mid_school_val7"
-        Me.subeme_chi_edu_mid_school_val7.Size = New System.Drawing.Size(58, 19)
-        Me.subeme_chi_edu_mid_school_val7.TabIndex = 15
-        '
-        'subeme_chi_edu_high_school_val7
-        '
-        Me.subeme_chi_edu_high_school_val7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_7BindingSource, "high_school_val", True))
-        Me.subeme_chi_edu_high_school_val7.Location = New System.Drawing.Point(400, 19)
-        Me.subeme_chi_edu_high_school_val7.Name = "subeme_chi_edu_high_school_val7"
-        Me.subeme_chi_edu_high_school_val7.Size = New System.Drawing.Size(58, 19)
-        Me.subeme_chi_edu_high_school_val7.TabIndex = 16
-        '
-        'subeme_chi_edu_college_school_val7
-        '
-        Me.subeme_chi_edu_college_school_val7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_7BindingSource, "univ_school_val", True))
-        Me.subeme_chi_edu_college_school_val7.Location = New System.Drawing.Point(510, 19)
-        Me.subeme_chi_edu_college_school_val7.Name = "subeme_chi_edu_college_school_val7"
-        Me.subeme_chi_edu_college_school_val7.Size = New System.Drawing.Size(58, 19)
-        Me.subeme_chi_edu_college_school_val7.TabIndex = 17
-        '
-        'subeme_chi_edu_school_test_val_btn7
-        '
-        Me.subeme_chi_edu_school_test_val_btn7.Location = New System.Drawing.Point(620, 17)
-        Me.subeme_chi_edu_school_test_val_btn7.Name = "subeme_chi_edu_school_test_val_btn7"
-        Me.subeme_chi_edu_school_test_val_btn7.Size = New System.Drawing.Size(100, 23)
-        Me.subeme_chi_edu_school_test_val_btn7.TabIndex = 18
-        Me.subeme_chi_edu_school_test_val_btn7.Text = "教育費参考資料"
-        Me.subeme_chi_edu_school_test_val_btn7.UseVisualStyleBackColor = True
-        '
-        'subeme_chi_edu_school_type_panel7
-        '
-        Me.subeme_chi_edu_school_type_panel7.Controls.Add(Me.subeme_chi_edu_area_mno7)
-        Me.subeme_chi_edu_school_type_panel7.Controls.Add(Me.subeme_chi_edu_area_label7)
-        Me.subeme_chi_edu_school_type_panel7.Controls.Add(Me.subeme_chi_edu_study_mno7)
-        Me.subeme_chi_edu_school_type_panel7.Controls.Add(Me.subeme_chi_edu_colleges_label7)
-        Me.subeme_chi_edu_school_type_panel7.Controls.Add(Me.subeme_chi_edu_college_mno7)
-        Me.subeme_chi_edu_school_type_panel7.Controls.Add(Me.subeme_chi_edu_high_school_mno7)
-        Me.subeme_chi_edu_school_type_panel7.Controls.Add(Me.subeme_chi_edu_mid_school_mno7)
-        Me.subeme_chi_edu_school_type_panel7.Controls.Add(Me.subeme_chi_edu_ele_school_mno7)
-        Me.subeme_chi_edu_school_type_panel7.Controls.Add(Me.subeme_chi_edu_kind_school_mno7)
-        Me.subeme_chi_edu_school_type_panel7.Controls.Add(Me.subeme_chi_edu_school_type_label7)
-        Me.subeme_chi_edu_school_type_panel7.Controls.Add(Me.subeme_chi_edu_college_label7)
-        Me.subeme_chi_edu_school_type_panel7.Controls.Add(Me.subeme_chi_edu_high_school_label7)
-        Me.subeme_chi_edu_school_type_panel7.Controls.Add(Me.subeme_chi_edu_mid_school_label7)
-        Me.subeme_chi_edu_school_type_panel7.Controls.Add(Me.subeme_chi_edu_ele_school_label7)
-        Me.subeme_chi_edu_school_type_panel7.Controls.Add(Me.subeme_chi_edu_kind_school_label7)
-        Me.subeme_chi_edu_school_type_panel7.Location = New System.Drawing.Point(3, 26)
-        Me.subeme_chi_edu_school_type_panel7.Name = "subeme_chi_edu_school_type_panel7"
-        Me.subeme_chi_edu_school_type_panel7.Size = New System.Drawing.Size(941, 46)
-        Me.subeme_chi_edu_school_type_panel7.TabIndex = 10
-        '
-        'subeme_chi_edu_area_mno7
-        '
-        Me.subeme_chi_edu_area_mno7.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl2_7BindingSource, "area_mno", True))
-        Me.subeme_chi_edu_area_mno7.DataSource = Me.Areamst62BindingSource
-        Me.subeme_chi_edu_area_mno7.DisplayMember = "area_name"
-        Me.subeme_chi_edu_area_mno7.FormattingEnabled = True
-        Me.subeme_chi_edu_area_mno7.Location = New System.Drawing.Point(730, 19)
-        Me.subeme_chi_edu_area_mno7.Name = "subeme_chi_edu_area_mno7"
-        Me.subeme_chi_edu_area_mno7.Size = New System.Drawing.Size(100, 20)
-        Me.subeme_chi_edu_area_mno7.TabIndex = 0
-        Me.subeme_chi_edu_area_mno7.ValueMember = "area_name"
-        '
-        'subeme_chi_edu_area_label7
-        '
-        Me.subeme_chi_edu_area_label7.AutoSize = True
-        Me.subeme_chi_edu_area_label7.Location = New System.Drawing.Point(730, 3)
-        Me.subeme_chi_edu_area_label7.Name = "subeme_chi_edu_area_label7"
-        Me.subeme_chi_edu_area_label7.Size = New System.Drawing.Size(100, 12)
-        Me.subeme_chi_edu_area_label7.TabIndex = 1
-        Me.subeme_chi_edu_area_label7.Text = "住まい"
-        '
-        'subeme_chi_edu_study_mno7
-        '
-        Me.subeme_chi_edu_study_mno7.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl2_7BindingSource, "study_mno", True))
-        Me.subeme_chi_edu_study_mno7.DataSource = Me.Studymst62BindingSource
-        Me.subeme_chi_edu_study_mno7.DisplayMember = "study_name"
-        Me.subeme_chi_edu_study_mno7.FormattingEnabled = True
-        Me.subeme_chi_edu_study_mno7.Location = New System.Drawing.Point(620, 19)
-        Me.subeme_chi_edu_study_mno7.Name = "subeme_chi_edu_study_mno7"
-        Me.subeme_chi_edu_study_mno7.Size = New System.Drawing.Size(100, 20)
-        Me.subeme_chi_edu_study_mno7.TabIndex = 2
-        Me.subeme_chi_edu_study_mno7.ValueMember = "study_name"
-        '
-        'subeme_chi_edu_colleges_label7
-        '
-        Me.subeme_chi_edu_colleges_label7.AutoSize = True
-        Me.subeme_chi_edu_colleges_label7.Location = New System.Drawing.Point(620, 3)
-        Me.subeme_chi_edu_colleges_label7.Name = "subeme_chi_edu_colleges_label7"
-        Me.subeme_chi_edu_colleges_label7.Size = New System.Drawing.Size(100, 12)
-        Me.subeme_chi_edu_colleges_label7.TabIndex = 3
-        Me.subeme_chi_edu_colleges_label7.Text = "学部"
-        '
-        'subeme_chi_edu_college_mno7
-        '
-        Me.subeme_chi_edu_college_mno7.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl2_7BindingSource, "collenge_mno", True))
-        Me.subeme_chi_edu_college_mno7.DataSource = Me.Collengemst62BindingSource
-        Me.subeme_chi_edu_college_mno7.DisplayMember = "collenge_name"
-        Me.subeme_chi_edu_college_mno7.FormattingEnabled = True
-        Me.subeme_chi_edu_college_mno7.Location = New System.Drawing.Point(510, 19)
-        Me.subeme_chi_edu_college_mno7.Name = "subeme_chi_edu_college_mno7"
-        Me.subeme_chi_edu_college_mno7.Size = New System.Drawing.Size(100, 20)
-        Me.subeme_chi_edu_college_mno7.TabIndex = 4
-        Me.subeme_chi_edu_college_mno7.ValueMember = "collenge_name"
-        '
-        'subeme_chi_edu_high_school_mno7
-        '
-        Me.subeme_chi_edu_high_school_mno7.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl2_7BindingSource, "high_school_mno", True))
-        Me.subeme_chi_edu_high_school_mno7.DataSource = Me.Schoolmstse6BindingSource
-        Me.subeme_chi_edu_high_school_mno7.DisplayMember = "school_name"
-        Me.subeme_chi_edu_high_school_mno7.FormattingEnabled = True
-        Me.subeme_chi_edu_high_school_mno7.Location = New System.Drawing.Point(400, 19)
-        Me.subeme_chi_edu_high_school_mno7.Name = "subeme_chi_edu_high_school_mno7"
-        Me.subeme_chi_edu_high_school_mno7.Size = New System.Drawing.Size(100, 20)
-        Me.subeme_chi_edu_high_school_mno7.TabIndex = 5
-        Me.subeme_chi_edu_high_school_mno7.ValueMember = "school_name"
-        '
-        'subeme_chi_edu_mid_school_mno7
-        '
-        Me.subeme_chi_edu_mid_school_mno7.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl2_7BindingSource, "mid_school_mno", True))
-        Me.subeme_chi_edu_mid_school_mno7.DataSource = Me.Schoolmstse61BindingSource
-        Me.subeme_chi_edu_mid_school_mno7.DisplayMember = "school_name"
-        Me.subeme_chi_edu_mid_school_mno7.FormattingEnabled = True
-        Me.subeme_chi_edu_mid_school_mno7.Location = New System.Drawing.Point(290, 19)
-        Me.subeme_chi_edu_mid_school_mno7.Name = "subeme_chi_edu_mid_school_mno7"
-        Me.subeme_chi_edu_mid_school_mno7.Size = New System.Drawing.Size(100, 20)
-        Me.subeme_chi_edu_mid_school_mno7.TabIndex = 6
-        Me.subeme_chi_edu_mid_school_mno7.ValueMember = "school_name"
-        '
-        'subeme_chi_edu_ele_school_mno7
-        '
-        Me.subeme_chi_edu_ele_school_mno7.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl2_7BindingSource, "ele_school_mno", True))
-        Me.subeme_chi_edu_ele_school_mno7.DataSource = Me.Schoolmstse62BindingSource
-        Me.subeme_chi_edu_ele_school_mno7.DisplayMember = "school_name"
-        Me.subeme_chi_edu_ele_school_mno7.FormattingEnabled = True
-        Me.subeme_chi_edu_ele_school_mno7.Location = New System.Drawing.Point(180, 19)
-        Me.subeme_chi_edu_ele_school_mno7.Name = "subeme_chi_edu_ele_school_mno7"
-        Me.subeme_chi_edu_ele_school_mno7.Size = New System.Drawing.Size(100, 20)
-        Me.subeme_chi_edu_ele_school_mno7.TabIndex = 7
-        Me.subeme_chi_edu_ele_school_mno7.ValueMember = "school_name"
-        '
-        'subeme_chi_edu_kind_school_mno7
-        '
-        Me.subeme_chi_edu_kind_school_mno7.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl2_7BindingSource, "kind_school_mno", True))
-        Me.subeme_chi_edu_kind_school_mno7.DataSource = Me.Schoolmstse63BindingSource
-        Me.subeme_chi_edu_kind_school_mno7.DisplayMember = "school_name"
-        Me.subeme_chi_edu_kind_school_mno7.FormattingEnabled = True
-        Me.subeme_chi_edu_kind_school_mno7.Location = New System.Drawing.Point(70, 19)
-        Me.subeme_chi_edu_kind_school_mno7.Name = "subeme_chi_edu_kind_school_mno7"
-        Me.subeme_chi_edu_kind_school_mno7.Size = New System.Drawing.Size(100, 20)
-        Me.subeme_chi_edu_kind_school_mno7.TabIndex = 8
-        Me.subeme_chi_edu_kind_school_mno7.ValueMember = "school_name"
-        '
-        'subeme_chi_edu_school_type_label7
-        '
-        Me.subeme_chi_edu_school_type_label7.AutoSize = True
-        Me.subeme_chi_edu_school_type_label7.Location = New System.Drawing.Point(5, 24)
-        Me.subeme_chi_edu_school_type_label7.Name = "subeme_chi_edu_school_type_label7"
-        Me.subeme_chi_edu_school_type_label7.Size = New System.Drawing.Size(60, 12)
-        Me.subeme_chi_edu_school_type_label7.TabIndex = 9
-        Me.subeme_chi_edu_school_type_label7.Text = "学校種別"
-        '
-        'subeme_chi_edu_college_label7
-        '
-        Me.subeme_chi_edu_college_label7.AutoSize = True
-        Me.subeme_chi_edu_college_label7.Location = New System.Drawing.Point(510, 3)
-        Me.subeme_chi_edu_college_label7.Name = "subeme_chi_edu_college_label7"
-        Me.subeme_chi_edu_college_label7.Size = New System.Drawing.Size(100, 12)
-        Me.subeme_chi_edu_college_label7.TabIndex = 10
-        Me.subeme_chi_edu_college_label7.Text = "大学"
-        '
-        'subeme_chi_edu_high_school_label7
-        '
-        Me.subeme_chi_edu_high_school_label7.AutoSize = True
-        Me.subeme_chi_edu_high_school_label7.Location = New System.Drawing.Point(400, 3)
-        Me.subeme_chi_edu_high_school_label7.Name = "subeme_chi_edu_high_school_label7"
-        Me.subeme_chi_edu_high_school_label7.Size = New System.Drawing.Size(100, 12)
-        Me.subeme_chi_edu_high_school_label7.TabIndex = 11
-        Me.subeme_chi_edu_high_school_label7.Text = "高校"
-        '
-        'subeme_chi_edu_mid_school_label7
-        '
-        Me.subeme_chi_edu_mid_school_label7.AutoSize = True
-        Me.subeme_chi_edu_mid_school_label7.Location = New System.Drawing.Point(290, 3)
-        Me.subeme_chi_edu_mid_school_label7.Name = "subeme_chi_edu_mid_school_label7"
-        Me.subeme_chi_edu_mid_school_label7.Size = New System.Drawing.Size(100, 12)
-        Me.subeme_chi_edu_mid_school_label7.TabIndex = 12
-        Me.subeme_chi_edu_mid_school_label7.Text = "中学校"
-        '
-        'subeme_chi_edu_ele_school_label7
-        '
-        Me.subeme_chi_edu_ele_school_label7.AutoSize = True
-        Me.subeme_chi_edu_ele_school_label7.Location = New System.Drawing.Point(180, 3)
-        Me.subeme_chi_edu_ele_school_label7.Name = "subeme_chi_edu_ele_school_label7"
-        Me.subeme_chi_edu_ele_school_label7.Size = New System.Drawing.Size(100, 12)
-        Me.subeme_chi_edu_ele_school_label7.TabIndex = 13
-        Me.subeme_chi_edu_ele_school_label7.Text = "小学校"
-        '
-        'subeme_chi_edu_kind_school_label7
-        '
-        Me.subeme_chi_edu_kind_school_label7.AutoSize = True
-        Me.subeme_chi_edu_kind_school_label7.Location = New System.Drawing.Point(70, 3)
-        Me.subeme_chi_edu_kind_school_label7.Name = "subeme_chi_edu_kind_school_label7"
-        Me.subeme_chi_edu_kind_school_label7.Size = New System.Drawing.Size(100, 12)
-        Me.subeme_chi_edu_kind_school_label7.TabIndex = 14
-        Me.subeme_chi_edu_kind_school_label7.Text = "幼稚園"
-        '
-        'subeme_chi_edu_all_val_panel7
-        '
-        Me.subeme_chi_edu_all_val_panel7.Controls.Add(Me.subeme_chi_edu_all_vals_label7)
-        Me.subeme_chi_edu_all_val_panel7.Controls.Add(Me.subeme_chi_edu_all_upval_label7)
-        Me.subeme_chi_edu_all_val_panel7.Location = New System.Drawing.Point(851, 74)
-        Me.subeme_chi_edu_all_val_panel7.Name = "subeme_chi_edu_all_val_panel7"
-        Me.subeme_chi_edu_all_val_panel7.Size = New System.Drawing.Size(91, 46)
-        Me.subeme_chi_edu_all_val_panel7.TabIndex = 11
-        '
-        'subeme_chi_edu_all_vals_label7
-        '
-        Me.subeme_chi_edu_all_vals_label7.AutoSize = True
-        Me.subeme_chi_edu_all_vals_label7.Location = New System.Drawing.Point(3, 3)
-        Me.subeme_chi_edu_all_vals_label7.Name = "subeme_chi_edu_all_vals_label7"
-        Me.subeme_chi_edu_all_vals_label7.Size = New System.Drawing.Size(60, 12)
-        Me.subeme_chi_edu_all_vals_label7.TabIndex = 0
-        Me.subeme_chi_edu_all_vals_label7.Text = "合計金額"
-        '
-        'subeme_chi_edu_all_upval_label7
-        '
-        Me.subeme_chi_edu_all_upval_label7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_7BindingSource, "upall_val", True))
-        Me.subeme_chi_edu_all_upval_label7.Location = New System.Drawing.Point(3, 30)
-        Me.subeme_chi_edu_all_upval_label7.Name = "subeme_chi_edu_all_upval_label7"
-        Me.subeme_chi_edu_all_upval_label7.Size = New System.Drawing.Size(80, 12)
-        Me.subeme_chi_edu_all_upval_label7.TabIndex = 1
-        '
-        'subeme_chi_edu6
-        '
-        Me.subeme_chi_edu6.Controls.Add(Me.subeme_chi_edu_grade_label6)
-        Me.subeme_chi_edu6.Controls.Add(Me.subeme_chi_edu_year_label6)
-        Me.subeme_chi_edu6.Controls.Add(Me.subeme_chi_edu_year_text6)
-        Me.subeme_chi_edu6.Controls.Add(Me.subeme_chi_edu_status_label6)
-        Me.subeme_chi_edu6.Controls.Add(Me.subeme_chi_edu_status_combo6)
-        Me.subeme_chi_edu6.Controls.Add(Me.subeme_chi_edu_fs_age_label6)
-        Me.subeme_chi_edu6.Controls.Add(Me.subeme_chi_edu_age_label6)
-        Me.subeme_chi_edu6.Controls.Add(Me.subeme_chi_edu_fsno_label6)
-        Me.subeme_chi_edu6.Controls.Add(Me.subeme_chi_edu_fsno_text6)
-        Me.subeme_chi_edu6.Controls.Add(Me.subeme_chi_edu_school_val_panel6)
-        Me.subeme_chi_edu6.Controls.Add(Me.subeme_chi_edu_school_type_panel6)
-        Me.subeme_chi_edu6.Controls.Add(Me.subeme_chi_edu_all_val_panel6)
-        Me.subeme_chi_edu6.Location = New System.Drawing.Point(6, 294)
-        Me.subeme_chi_edu6.Name = "subeme_chi_edu6"
-        Me.subeme_chi_edu6.Size = New System.Drawing.Size(951, 124)
-        Me.subeme_chi_edu6.TabIndex = 4
-        '
-        'subeme_chi_edu_grade_label6
-        '
-        Me.subeme_chi_edu_grade_label6.AutoSize = True
-        Me.subeme_chi_edu_grade_label6.Location = New System.Drawing.Point(413, 8)
-        Me.subeme_chi_edu_grade_label6.Name = "subeme_chi_edu_grade_label6"
-        Me.subeme_chi_edu_grade_label6.Size = New System.Drawing.Size(30, 12)
-        Me.subeme_chi_edu_grade_label6.TabIndex = 0
-        Me.subeme_chi_edu_grade_label6.Text = "年生"
-        '
-        'subeme_chi_edu_year_label6
-        '
-        Me.subeme_chi_edu_year_label6.AutoSize = True
-        Me.subeme_chi_edu_year_label6.Location = New System.Drawing.Point(351, 8)
-        Me.subeme_chi_edu_year_label6.Name = "subeme_chi_edu_year_label6"
-        Me.subeme_chi_edu_year_label6.Size = New System.Drawing.Size(30, 12)
-        Me.subeme_chi_edu_year_label6.TabIndex = 1
-        Me.subeme_chi_edu_year_label6.Text = "学年"
-        '
-        'subeme_chi_edu_year_text6
-        '
-        Me.subeme_chi_edu_year_text6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_6BindingSource, "sch_status_grade", True))
-        Me.subeme_chi_edu_year_text6.Location = New System.Drawing.Point(387, 8)
-        Me.subeme_chi_edu_year_text6.Name = "subeme_chi_edu_year_text6"
-        Me.subeme_chi_edu_year_text6.Size = New System.Drawing.Size(20, 12)
-        Me.subeme_chi_edu_year_text6.TabIndex = 2
-        '
-        'subeme_chi_edu_status_label6
-        '
-        Me.subeme_chi_edu_status_label6.AutoSize = True
-        Me.subeme_chi_edu_status_label6.Location = New System.Drawing.Point(229, 8)
-        Me.subeme_chi_edu_status_label6.Name = "subeme_chi_edu_status_label6"
-        Me.subeme_chi_edu_status_label6.Size = New System.Drawing.Size(50, 12)
-        Me.subeme_chi_edu_status_label6.TabIndex = 3
-        Me.subeme_chi_edu_status_label6.Text = "就学状況"
-        '
-        'subeme_chi_edu_status_combo6
-        '
-        Me.subeme_chi_edu_status_combo6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_6BindingSource, "sch_status_mno", True))
-        Me.subeme_chi_edu_status_combo6.Location = New System.Drawing.Point(285, 8)
-        Me.subeme_chi_edu_status_combo6.Name = "subeme_chi_edu_status_combo6"
-        Me.subeme_chi_edu_status_combo6.Size = New System.Drawing.Size(60, 12)
-        Me.subeme_chi_edu_status_combo6.TabIndex = 4
-        '
-        'subeme_chi_edu_fs_age_label6
-        '
-        Me.subeme_chi_edu_fs_age_label6.AutoSize = True
-        Me.subeme_chi_edu_fs_age_label6.Location = New System.Drawing.Point(183, 8)
-        Me.subeme_chi_edu_fs_age_label6.Name = "subeme_chi_edu_fs_age_label6"
-        Me.subeme_chi_edu_fs_age_label6.Size = New System.Drawing.Size(40, 12)
-        Me.subeme_chi_edu_fs_age_label6.TabIndex = 5
-        '
-        'subeme_chi_edu_age_label6
-        '
-        Me.subeme_chi_edu_age_label6.AutoSize = True
-        Me.subeme_chi_edu_age_label6.Location = New System.Drawing.Point(147, 8)
-        Me.subeme_chi_edu_age_label6.Name = "subeme_chi_edu_age_label6"
-        Me.subeme_chi_edu_age_label6.Size = New System.Drawing.Size(30, 12)
-        Me.subeme_chi_edu_age_label6.TabIndex = 6
-        Me.subeme_chi_edu_age_label6.Text = "年齢"
-        '
-        'subeme_chi_edu_fsno_label6
-        '
-        Me.subeme_chi_edu_fsno_label6.AutoSize = True
-        Me.subeme_chi_edu_fsno_label6.Location = New System.Drawing.Point(5, 8)
-        Me.subeme_chi_edu_fsno_label6.Name = "subeme_chi_edu_fsno_label6"
-        Me.subeme_chi_edu_fsno_label6.Size = New System.Drawing.Size(40, 12)
-        Me.subeme_chi_edu_fsno_label6.TabIndex = 7
-        Me.subeme_chi_edu_fsno_label6.Text = "お子様"
-        '
-        'subeme_chi_edu_fsno_text6
-        '
-        Me.subeme_chi_edu_fsno_text6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_6BindingSource, "child_edu_fs_no", True))
-        Me.subeme_chi_edu_fsno_text6.Location = New System.Drawing.Point(51, 8)
-        Me.subeme_chi_edu_fsno_text6.Name = "subeme_chi_edu_fsno_text6"
-        Me.subeme_chi_edu_fsno_text6.Size = New System.Drawing.Size(90, 12)
-        Me.subeme_chi_edu_fsno_text6.TabIndex = 8
-        '
-        'subeme_chi_edu_school_val_panel6
-        '
-        Me.subeme_chi_edu_school_val_panel6.Controls.Add(Me.subeme_chi_edu_kind_school_val6)
-        Me.subeme_chi_edu_school_val_panel6.Controls.Add(Me.subeme_chi_edu_colleges_val_label6)
-        Me.subeme_chi_edu_school_val_panel6.Controls.Add(Me.subeme_chi_edu_college_val_det_btn6)
-        Me.subeme_chi_edu_school_val_panel6.Controls.Add(Me.subeme_chi_edu_college_val_label6)
-        Me.subeme_chi_edu_school_val_panel6.Controls.Add(Me.subeme_chi_edu_high_val_det_btn6)
-        Me.subeme_chi_edu_school_val_panel6.Controls.Add(Me.subeme_chi_edu_high_val_label6)
-        Me.subeme_chi_edu_school_val_panel6.Controls.Add(Me.subeme_chi_edu_mid_val_det_btn6)
-        Me.subeme_chi_edu_school_val_panel6.Controls.Add(Me.subeme_chi_edu_mid_val_label6)
-        Me.subeme_chi_edu_school_val_panel6.Controls.Add(Me.subeme_chi_edu_ele_val_det_btn6)
-        Me.subeme_chi_edu_school_val_panel6.Controls.Add(Me.subeme_chi_edu_ele_val_label6)
-        Me.subeme_chi_edu_school_val_panel6.Controls.Add(Me.subeme_chi_edu_kind_val_det_btn6)
-        Me.subeme_chi_edu_school_val_panel6.Controls.Add(Me.subeme_chi_edu_kind_val_label6)
-        Me.subeme_chi_edu_school_val_panel6.Controls.Add(Me.subeme_chi_edu_school_val_label6)
-        Me.subeme_chi_edu_school_val_panel6.Controls.Add(Me.subeme_chi_edu_all_val_label6)
-        Me.subeme_chi_edu_school_val_panel6.Controls.Add(Me.subeme_chi_edu_ele_school_val6)
-        Me.subeme_chi_edu_school_val_panel6.Controls.Add(Me.subeme_chi_edu_mid_school_val6)
-        Me.subeme_chi_edu_school_val_panel6.Controls.Add(Me.subeme_chi_edu_high_school_val6)
-        Me.subeme_chi_edu_school_val_panel6.Controls.Add(Me.subeme_chi_edu_college_school_val6)
-        Me.subeme_chi_edu_school_val_panel6.Controls.Add(Me.subeme_chi_edu_school_test_val_btn6)
-        Me.subeme_chi_edu_school_val_panel6.Location = New System.Drawing.Point(3, 74)
-        Me.subeme_chi_edu_school_val_panel6.Name = "subeme_chi_edu_school_val_panel6"
-        Me.subeme_chi_edu_school_val_panel6.Size = New System.Drawing.Size(845, 46)
-        Me.subeme_chi_edu_school_val_panel6.TabIndex = 9
-        '
-        'subeme_chi_edu_kind_school_val6
-        '
-        Me.subeme_chi_edu_kind_school_val6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_6BindingSource, "kind_school_val", True))
-        Me.subeme_chi_edu_kind_school_val6.Location = New System.Drawing.Point(70, 19)
-        Me.subeme_chi_edu_kind_school_val6.Name = "subeme_chi_edu_kind_school_val6"
-        Me.subeme_chi_edu_kind_school_val6.Size = New System.Drawing.Size(58, 19)
-        Me.subeme_chi_edu_kind_school_val6.TabIndex = 0
-        '
-        'subeme_chi_edu_colleges_val_label6
-        '
-        Me.subeme_chi_edu_colleges_val_label6.AutoSize = True
-        Me.subeme_chi_edu_colleges_val_label6.Location = New System.Drawing.Point(620, 3)
-        Me.subeme_chi_edu_colleges_val_label6.Name = "subeme_chi_edu_colleges_val_label6"
-        Me.subeme_chi_edu_colleges_val_label6.Size = New System.Drawing.Size(100, 12)
-        Me.subeme_chi_edu_colleges_val_label6.TabIndex = 1
-        Me.subeme_chi_edu_colleges_val_label6.Text = "大学等"
-        '
-        'subeme_chi_edu_college_val_det_btn6
-        '
-        Me.subeme_chi_edu_college_val_det_btn6.Location = New System.Drawing.Point(570, 18)
-        Me.subeme_chi_edu_college_val_det_btn6.Name = "subeme_chi_edu_college_val_det_btn6"
-        Me.subeme_chi_edu_college_val_det_btn6.Size = New System.Drawing.Size(40, 21)
-        Me.subeme_chi_edu_college_val_det_btn6.TabIndex = 2
-        Me.subeme_chi_edu_college_val_det_btn6.Text = "詳細"
-        Me.subeme_chi_edu_college_val_det_btn6.UseVisualStyleBackColor = True
-        '
-        'subeme_chi_edu_college_val_label6
-        '
-        Me.subeme_chi_edu_college_val_label6.AutoSize = True
-        Me.subeme_chi_edu_college_val_label6.Location = New System.Drawing.Point(510, 3)
-        Me.subeme_chi_edu_college_val_label6.Name = "subeme_chi_edu_college_val_label6"
-        Me.subeme_chi_edu_college_val_label6.Size = New System.Drawing.Size(100, 12)
-        Me.subeme_chi_edu_college_val_label6.TabIndex = 3
-        Me.subeme_chi_edu_college_val_label6.Text = "大学"
-        '
-        'subeme_chi_edu_high_val_det_btn6
-        '
-        Me.subeme_chi_edu_high_val_det_btn6.Location = New System.Drawing.Point(460, 18)
-        Me.subeme_chi_edu_high_val_det_btn6.Name = "subeme_chi_edu_high_val_det_btn6"
-        Me.subeme_chi_edu_high_val_det_btn6.Size = New System.Drawing.Size(40, 21)
-        Me.subeme_chi_edu_high_val_det_btn6.TabIndex = 4
-        Me.subeme_chi_edu_high_val_det_btn6.Text = "詳細"
-        Me.subeme_chi_edu_high_val_det_btn6.UseVisualStyleBackColor = True
-        '
-        'subeme_chi_edu_high_val_label6
-        '
-        Me.subeme_chi_edu_high_val_label6.AutoSize = True
-        Me.subeme_chi_edu_high_val_label6.Location = New System.Drawing.Point(400, 3)
-        Me.subeme_chi_edu_high_val_label6.Name = "subeme_chi_edu_high_val_label6"
-        Me.subeme_chi_edu_high_val_label6.Size = New System.Drawing.Size(100, 12)
-        Me.subeme_chi_edu_high_val_label6.TabIndex = 5
-        Me.subeme_chi_edu_high_val_label6.Text = "高校"
-        '
-        'subeme_chi_edu_mid_val_det_btn6
-        '
-        Me.subeme_chi_edu_mid_val_det_btn6.Location = New System.Drawing.Point(350, 18)
-        Me.subeme_chi_edu_mid_val_det_btn6.Name = "subeme_chi_edu_mid_val_det_btn6"
-        Me.subeme_chi_edu_mid_val_det_btn6.Size = New System.Drawing.Size(40, 21)
-        Me.subeme_chi_edu_mid_val_det_btn6.TabIndex = 6
-        Me.subeme_chi_edu_mid_val_det_btn6.Text = "詳細"
-        Me.subeme_chi_edu_mid_val_det_btn6.UseVisualStyleBackColor = True
-        '
-        'subeme_chi_edu_mid_val_label6
-        '
-        Me.subeme_chi_edu_mid_val_label6.AutoSize = True
-        Me.subeme_chi_edu_mid_val_label6.Location = New System.Drawing.Point(290, 3)
-        Me.subeme_chi_edu_mid_val_label6.Name = "subeme_chi_edu_mid_val_label6"
-        Me.subeme_chi_edu_mid_val_label6.Size = New System.Drawing.Size(100, 12)
-        Me.subeme_chi_edu_mid_val_label6.TabIndex = 7
-        Me.subeme_chi_edu_mid_val_label6.Text = "中学校"
-        '
-        'subeme_chi_edu_ele_val_det_btn6
-        '
-        Me.subeme_chi_edu_ele_val_det_btn6.Location = New System.Drawing.Point(240, 18)
-        Me.subeme_chi_edu_ele_val_det_btn6.Name = "subeme_chi_edu_ele_val_det_btn6"
-        Me.subeme_chi_edu_ele_val_det_btn6.Size = New System.Drawing.Size(40, 21)
-        Me.subeme_chi_edu_ele_val_det_btn6.TabIndex = 8
-        Me.subeme_chi_edu_ele_val_det_btn6.Text = "詳細"
-        Me.subeme_chi_edu_ele_val_det_btn6.UseVisualStyleBackColor = True
-        '
-        'subeme_chi_edu_ele_val_label6
-        '
-        Me.subeme_chi_edu_ele_val_label6.AutoSize = True
-        Me.subeme_chi_edu_ele_val_label6.Location = New System.Drawing.Point(180, 3)
-        Me.subeme_chi_edu_ele_val_label6.Name = "subeme_chi_edu_ele_val_label6"
-        Me.subeme_chi_edu_ele_val_label6.Size = New System.Drawing.Size(100, 12)
-        Me.subeme_chi_edu_ele_val_label6.TabIndex = 9
-        Me.subeme_chi_edu_ele_val_label6.Text = "小学校"
-        '
-        'subeme_chi_edu_kind_val_det_btn6
-        '
-        Me.subeme_chi_edu_kind_val_det_btn6.Location = New System.Drawing.Point(130, 18)
-        Me.subeme_chi_edu_kind_val_det_btn6.Name = "subeme_chi_edu_kind_val_det_btn6"
-        Me.subeme_chi_edu_kind_val_det_btn6.Size = New System.Drawing.Size(40, 21)
-        Me.subeme_chi_edu_kind_val_det_btn6.TabIndex = 10
-        Me.subeme_chi_edu_kind_val_det_btn6.Text = "詳細"
-        Me.subeme_chi_edu_kind_val_det_btn6.UseVisualStyleBackColor = True
-        '
-        'subeme_chi_edu_kind_val_label6
-        '
-        Me.subeme_chi_edu_kind_val_label6.AutoSize = True
-        Me.subeme_chi_edu_kind_val_label6.Location = New System.Drawing.Point(70, 3)
-        Me.subeme_chi_edu_kind_val_label6.Name = "subeme_chi_edu_kind_val_label6"
-        Me.subeme_chi_edu_kind_val_label6.Size = New System.Drawing.Size(100, 12)
-        Me.subeme_chi_edu_kind_val_label6.TabIndex = 11
-        Me.subeme_chi_edu_kind_val_label6.Text = "幼稚園"
-        '
-        'subeme_chi_edu_school_val_label6
-        '
-        Me.subeme_chi_edu_school_val_label6.AutoSize = True
-        Me.subeme_chi_edu_school_val_label6.Location = New System.Drawing.Point(5, 24)
-        Me.subeme_chi_edu_school_val_label6.Name = "subeme_chi_edu_school_val_label6"
-        Me.subeme_chi_edu_school_val_label6.Size = New System.Drawing.Size(60, 12)
-        Me.subeme_chi_edu_school_val_label6.TabIndex = 12
-        Me.subeme_chi_edu_school_val_label6.Text = "教育費"
-        '
-        'subeme_chi_edu_all_val_label6
-        '
-        Me.subeme_chi_edu_all_val_label6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_6BindingSource, "all_val", True))
-        Me.subeme_chi_edu_all_val_label6.Location = New System.Drawing.Point(3, 17)
-        Me.subeme_chi_edu_all_val_label6.Name = "subeme_chi_edu_all_val_label6"
-        Me.subeme_chi_edu_all_val_label6.Size = New System.Drawing.Size(80, 12)
-        Me.subeme_chi_edu_all_val_label6.TabIndex = 13
-        '
-        'subeme_chi_edu_ele_school_val6
-        '
-        Me.subeme_chi_edu_ele_school_val6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_6BindingSource, "ele_school_val", True))
-        Me.subeme_chi_edu_ele_school_val6.Location = New System.Drawing.Point(180, 19)
-        Me.subeme_chi_edu_ele_school_val6.Name = "subeme_chi_edu_ele_school_val6"
-        Me.subeme_chi_edu_ele_school_val6.Size = New System.Drawing.Size(58, 19)
-        Me.subeme_chi_edu_ele_school_val6.TabIndex = 14
-        '
-        'subeme_chi_edu_mid_school_val6
-        '
-        Me.subeme_chi_edu_mid_school_val6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_6BindingSource, "mid_school_val", True))
-        Me.subeme_chi_edu_mid_school_val6.Location = New System.Drawing.Point(290, 19)
-        Me.subeme_chi_edu_mid_school_val6.Name = "subeme_chi_edu_mid_school_val6"
-        Me.subeme_chi_edu_mid_school_val6.Size = New System.Drawing.Size(58, 19)
-        Me.subeme_chi_edu_mid_school_val6.TabIndex = 15
-        '
-        'subeme_chi_edu_high_school_val6
-        '
-        Me.subeme_chi_edu_high_school_val6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_6BindingSource, "high_school_val", True))
-        Me.subeme_chi_edu_high_school_val6.Location = New System.Drawing.Point(400, 19)
-        Me.subeme_chi_edu_high_school_val6.Name = "subeme_chi_edu_high_school_val6"
-        Me.subeme_chi_edu_high_school_val6.Size = New System.Drawing.Size(58, 19)
-        Me.subeme_chi_edu_high_school_val6.TabIndex = 16
-        '
-        'subeme_chi_edu_college_school_val6
-        '
-        Me.subeme_chi_edu_college_school_val6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_6BindingSource, "univ_school_val", True))
-        Me.subeme_chi_edu_college_school_val6.Location = New System.Drawing.Point(510, 19)
-        Me.subeme_chi_edu_college_school_val6.Name = "subeme_chi_edu_college_school_val6"
-        Me.subeme_chi_edu_college_school_val6.Size = New System.Drawing.Size(58, 19)
-        Me.subeme_chi_edu_college_school_val6.TabIndex = 17
-        '
-        'subeme_chi_edu_school_test_val_btn6
-        '
-        Me.subeme_chi_edu_school_test_val_btn6.Location = New System.Drawing.Point(620, 17)
-        Me.subeme_chi_edu_school_test_val_btn6.Name = "subeme_chi_edu_school_test_val_btn6"
-        Me.subeme_chi_edu_school_test_val_btn6.Size = New System.Drawing.Size(100, 23)
-        Me.subeme_chi_edu_school_test_val_btn6.TabIndex = 18
-        Me.subeme_chi_edu_school_test_val_btn6.Text = "教育費参考資料"
-        Me.subeme_chi_edu_school_test_val_btn6.UseVisualStyleBackColor = True
-        '
-        'subeme_chi_edu_school_type_panel6
-        '
-        Me.subeme_chi_edu_school_type_panel6.Controls.Add(Me.subeme_chi_edu_area_mno6)
-        Me.subeme_chi_edu_school_type_panel6.Controls.Add(Me.subeme_chi_edu_area_label6)
-        Me.subeme_chi_edu_school_type_panel6.Controls.Add(Me.subeme_chi_edu_study_mno6)
-        Me.subeme_chi_edu_school_type_panel6.Controls.Add(Me.subeme_chi_edu_colleges_label6)
-        Me.subeme_chi_edu_school_type_panel6.Controls.Add(Me.subeme_chi_edu_college_mno6)
-        Me.subeme_chi_edu_school_type_panel6.Controls.Add(Me.subeme_chi_edu_high_school_mno6)
-        Me.subeme_chi_edu_school_type_panel6.Controls.Add(Me.subeme_chi_edu_mid_school_mno6)
-        Me.subeme_chi_edu_school_type_panel6.Controls.Add(Me.subeme_chi_edu_ele_school_mno6)
-        Me.subeme_chi_edu_school_type_panel6.Controls.Add(Me.subeme_chi_edu_kind_school_mno6)
-        Me.subeme_chi_edu_school_type_panel6.Controls.Add(Me.subeme_chi_edu_school_type_label6)
-        Me.subeme_chi_edu_school_type_panel6.Controls.Add(Me.subeme_chi_edu_college_label6)
-        Me.subeme_chi_edu_school_type_panel6.Controls.Add(Me.subeme_chi_edu_high_school_label6)
-        Me.subeme_chi_edu_school_type_panel6.Controls.Add(Me.subeme_chi_edu_mid_school_label6)
-        Me.subeme_chi_edu_school_type_panel6.Controls.Add(Me.subeme_chi_edu_ele_school_label6)
-        Me.subeme_chi_edu_school_type_panel6.Controls.Add(Me.subeme_chi_edu_kind_school_label6)
-        Me.subeme_chi_edu_school_type_panel6.Location = New System.Drawing.Point(3, 26)
-        Me.subeme_chi_edu_school_type_panel6.Name = "subeme_chi_edu_school_type_panel6"
-        Me.subeme_chi_edu_school_type_panel6.Size = New System.Drawing.Size(941, 46)
-        Me.subeme_chi_edu_school_type_panel6.TabIndex = 10
-        '
-        'subeme_chi_edu_area_mno6
-        '
-        Me.subeme_chi_edu_area_mno6.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl2_6BindingSource, "area_mno", True))
-        Me.subeme_chi_edu_area_mno6.DataSource = Me.Areamst52BindingSource
-        Me.subeme_chi_edu_area_mno6.DisplayMember = "area_name"
-        Me.subeme_chi_edu_area_mno6.FormattingEnabled = True
-        Me.subeme_chi_edu_area_mno6.Location = New System.Drawing.Point(730, 19)
-        Me.subeme_chi_edu_area_mno6.Name = "subeme_chi_edu_area_mno6"
-        Me.subeme_chi_edu_area_mno6.Size = New System.Drawing.Size(100, 20)
-        Me.subeme_chi_edu_area_mno6.TabIndex = 0
-        Me.subeme_chi_edu_area_mno6.ValueMember = "area_name"
-        '
-        'subeme_chi_edu_area_label6
-        '
-        Me.subeme_chi_edu_area_label6.AutoSize = True
-        Me.subeme_chi_edu_area_label6.Location = New System.Drawing.Point(730, 3)
-        Me.subeme_chi_edu_area_label6.Name = "subeme_chi_edu_area_label6"
-        Me.subeme_chi_edu_area_label6.Size = New System.Drawing.Size(100, 12)
-        Me.subeme_chi_edu_area_label6.TabIndex = 1
-        Me.subeme_chi_edu_area_label6.Text = "住まい"
-        '
-        'subeme_chi_edu_study_mno6
-        '
-        Me.subeme_chi_edu_study_mno6.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl2_6BindingSource, "study_mno", True))
-        Me.subeme_chi_edu_study_mno6.DataSource = Me.Studymst52BindingSource
-        Me.subeme_chi_edu_study_mno6.DisplayMember = "study_name"
-        Me.subeme_chi_edu_study_mno6.FormattingEnabled = True
-        Me.subeme_chi_edu_study_mno6.Location = New System.Drawing.Point(620, 19)
-        Me.subeme_chi_edu_study_mno6.Name = "subeme_chi_edu_study_mno6"
-        Me.subeme_chi_edu_study_mno6.Size = New System.Drawing.Size(100, 20)
-        Me.subeme_chi_edu_study_mno6.TabIndex = 2
-        Me.subeme_chi_edu_study_mno6.ValueMember = "study_name"
-        '
-        'subeme_chi_edu_colleges_label6
-        '
-        Me.subeme_chi_edu_colleges_label6.AutoSize = True
-        Me.subeme_chi_edu_colleges_label6.Location = New System.Drawing.Point(620, 3)
-        Me.subeme_chi_edu_colleges_label6.Name = "subeme_chi_edu_colleges_label6"
-        Me.subeme_chi_edu_colleges_label6.Size = New System.Drawing.Size(100, 12)
-        Me.subeme_chi_edu_colleges_label6.TabIndex = 3
-        Me.subeme_chi_edu_colleges_label6.Text = "学部"
-        '
-        'subeme_chi_edu_college_mno6
-        '
-        Me.subeme_chi_edu_college_mno6.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl2_6BindingSource, "collenge_mno", True))
-        Me.subeme_chi_edu_college_mno6.DataSource = Me.Collengemst52BindingSource
-        Me.subeme_chi_edu_college_mno6.DisplayMember = "collenge_name"
-        Me.subeme_chi_edu_college_mno6.FormattingEnabled = True
-        Me.subeme_chi_edu_college_mno6.Location = New System.Drawing.Point(510, 19)
-        Me.subeme_chi_edu_college_mno6.Name = "subeme_chi_edu_college_mno6"
-        Me.subeme_chi_edu_college_mno6.Size = New System.Drawing.Size(100, 20)
-        Me.subeme_chi_edu_college_mno6.TabIndex = 4
-        Me.subeme_chi_edu_college_mno6.ValueMember = "collenge_name"
-        '
-        'subeme_chi_edu_high_school_mno6
-        '
-        Me.subeme_chi_edu_high_school_mno6.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl2_6BindingSource, "high_school_mno", True))
-        Me.subeme_chi_edu_high_school_mno6.DataSource = Me.Schoolmstse5BindingSource
-        Me.subeme_chi_edu_high_school_mno6.DisplayMember = "school_name"
-        Me.subeme_chi_edu_high_school_mno6.FormattingEnabled = True
-        Me.subeme_chi_edu_high_school_mno6.Location = New System.Drawing.Point(400, 19)
-        Me.subeme_chi_edu_high_school_mno6.Name = "subeme_chi_edu_high_school_mno6"
-        Me.subeme_chi_edu_high_school_mno6.Size = New System.Drawing.Size(100, 20)
-        Me.subeme_chi_edu_high_school_mno6.TabIndex = 5
-        Me.subeme_chi_edu_high_school_mno6.ValueMember = "school_name"
-        '
-        'subeme_chi_edu_mid_school_mno6
-        '
-        Me.subeme_chi_edu_mid_school_mno6.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl2_6BindingSource, "mid_school_mno", True))
-        Me.subeme_chi_edu_mid_school_mno6.DataSource = Me.Schoolmstse51BindingSource
-        Me.subeme_chi_edu_mid_school_mno6.DisplayMember = "school_name"
-        Me.subeme_chi_edu_mid_school_mno6.FormattingEnabled = True
-        Me.subeme_chi_edu_mid_school_mno6.Location = New System.Drawing.Point(290, 19)
-        Me.subeme_chi_edu_mid_school_mno6.Name = "subeme_chi_edu_mid_school_mno6"
-        Me.subeme_chi_edu_mid_school_mno6.Size = New System.Drawing.Size(100, 20)
-        Me.subeme_chi_edu_mid_school_mno6.TabIndex = 6
-        Me.subeme_chi_edu_mid_school_mno6.ValueMember = "school_name"
-        '
-        'subeme_chi_edu_ele_school_mno6
-        '
-        Me.subeme_chi_edu_ele_school_mno6.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl2_6BindingSource, "ele_school_mno", True))
-        Me.subeme_chi_edu_ele_school_mno6.DataSource = Me.Schoolmstse52BindingSource
-        Me.subeme_chi_edu_ele_school_mno6.DisplayMember = "school_name"
-        Me.subeme_chi_edu_ele_school_mno6.FormattingEnabled = True
-        Me.subeme_chi_edu_ele_school_mno6.Location = New System.Drawing.Point(180, 19)
-        Me.subeme_chi_edu_ele_school_mno6.Name = "subeme_chi_edu_ele_school_mno6"
-        Me.subeme_chi_edu_ele_school_mno6.Size = New System.Drawing.Size(100, 20)
-        Me.subeme_chi_edu_ele_school_mno6.TabIndex = 7
-        Me.subeme_chi_edu_ele_school_mno6.ValueMember = "school_name"
-        '
-        'subeme_chi_edu_kind_school_mno6
-        '
-        Me.subeme_chi_edu_kind_school_mno6.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl2_6BindingSource, "kind_school_mno", True))
-        Me.subeme_chi_edu_kind_school_mno6.DataSource = Me.Schoolmstse53BindingSource
-        Me.subeme_chi_edu_kind_school_mno6.DisplayMember = "school_name"
-        Me.subeme_chi_edu_kind_school_mno6.FormattingEnabled = True
-        Me.subeme_chi_edu_kind_school_mno6.Location = New System.Drawing.Point(70, 19)
-        Me.subeme_chi_edu_kind_school_mno6.Name = "subeme_chi_edu_kind_school_mno6"
-        Me.subeme_chi_edu_kind_school_mno6.Size = New System.Drawing.Size(100, 20)
-        Me.subeme_chi_edu_kind_school_mno6.TabIndex = 8
-        Me.subeme_chi_edu_kind_school_mno6.ValueMember = "school_name"
-        '
-        'subeme_chi_edu_school_type_label6
-        '
-        Me.subeme_chi_edu_school_type_label6.AutoSize = True
-        Me.subeme_chi_edu_school_type_label6.Location = New System.Drawing.Point(5, 24)
-        Me.subeme_chi_edu_school_type_label6.Name = "subeme_chi_edu_school_type_label6"
-        Me.subeme_chi_edu_school_type_label6.Size = New System.Drawing.Size(60, 12)
-        Me.subeme_chi_edu_school_type_label6.TabIndex = 9
-        Me.subeme_chi_edu_school_type_label6.Text = "学校種別"
-        '
-        'subeme_chi_edu_college_label6
-        '
-        Me.subeme_chi_edu_college_label6.AutoSize = True
-        Me.subeme_chi_edu_college_label6.Location = New System.Drawing.Point(510, 3)
-        Me.subeme_chi_edu_college_label6.Name = "subeme_chi_edu_college_label6"
-        Me.subeme_chi_edu_college_label6.Size = New System.Drawing.Size(100, 12)
-        Me.subeme_chi_edu_college_label6.TabIndex = 10
-        Me.subeme_chi_edu_college_label6.Text = "大学"
-        '
-        'subeme_chi_edu_high_school_label6
-        '
-        Me.subeme_chi_edu_high_school_label6.AutoSize = True
-        Me.subeme_chi_edu_high_school_label6.Location = New System.Drawing.Point(400, 3)
-        Me.subeme_chi_edu_high_school_label6.Name = "subeme_chi_edu_high_school_label6"
-        Me.subeme_chi_edu_high_school_label6.Size = New System.Drawing.Size(100, 12)
-        Me.subeme_chi_edu_high_school_label6.TabIndex = 11
-        Me.subeme_chi_edu_high_school_label6.Text = "高校"
-        '
-        'subeme_chi_edu_mid_school_label6
-        '
-        Me.subeme_chi_edu_mid_school_label6.AutoSize = True
-        Me.subeme_chi_edu_mid_school_label6.Location = New System.Drawing.Point(290, 3)
-        Me.subeme_chi_edu_mid_school_label6.Name = "subeme_chi_edu_mid_school_label6"
-        Me.subeme_chi_edu_mid_school_label6.Size = New System.Drawing.Size(100, 12)
-        Me.subeme_chi_edu_mid_school_label6.TabIndex = 12
-        Me.subeme_chi_edu_mid_school_label6.Text = "中学校"
-        '
-        'subeme_chi_edu_ele_school_label6
-        '
-        Me.subeme_chi_edu_ele_school_label6.AutoSize = True
-        Me.subeme_chi_edu_ele_school_label6.Location = New System.Drawing.Point(180, 3)
-        Me.subeme_chi_edu_ele_school_label6.Name = "subeme_chi_edu_ele_school_label6"
-        Me.subeme_chi_edu_ele_school_label6.Size = New System.Drawing.Size(100, 12)
-        Me.subeme_chi_edu_ele_school_label6.TabIndex = 13
-        Me.subeme_chi_edu_ele_school_label6.Text = "小学校"
-        '
-        'subeme_chi_edu_kind_school_label6
-        '
-        Me.subeme_chi_edu_kind_school_label6.AutoSize = True
-        Me.subeme_chi_edu_kind_school_label6.Location = New System.Drawing.Point(70, 3)
-        Me.subeme_chi_edu_kind_school_label6.Name = "subeme_chi_edu_kind_school_label6"
-        Me.subeme_chi_edu_kind_school_label6.Size = New System.Drawing.Size(100, 12)
-        Me.subeme_chi_edu_kind_school_label6.TabIndex = 14
-        Me.subeme_chi_edu_kind_school_label6.Text = "幼稚園"
-        '
-        'subeme_chi_edu_all_val_panel6
-        '
-        Me.subeme_chi_edu_all_val_panel6.Controls.Add(Me.subeme_chi_edu_all_vals_label6)
-        Me.subeme_chi_edu_all_val_panel6.Controls.Add(Me.subeme_chi_edu_all_upval_label6)
-        Me.subeme_chi_edu_all_val_panel6.Location = New System.Drawing.Point(851, 74)
-        Me.subeme_chi_edu_all_val_panel6.Name = "subeme_chi_edu_all_val_panel6"
-        Me.subeme_chi_edu_all_val_panel6.Size = New System.Drawing.Size(91, 46)
-        Me.subeme_chi_edu_all_val_panel6.TabIndex = 11
-        '
-        'subeme_chi_edu_all_vals_label6
-        '
-        Me.subeme_chi_edu_all_vals_label6.AutoSize = True
-        Me.subeme_chi_edu_all_vals_label6.Location = New System.Drawing.Point(3, 3)
-        Me.subeme_chi_edu_all_vals_label6.Name = "subeme_chi_edu_all_vals_label6"
-        Me.subeme_chi_edu_all_vals_label6.Size = New System.Drawing.Size(60, 12)
-        Me.subeme_chi_edu_all_vals_label6.TabIndex = 0
-        Me.subeme_chi_edu_all_vals_label6.Text = "合計金額"
-        '
-        'subeme_chi_edu_all_upval_label6
-        '
-        Me.subeme_chi_edu_all_upval_label6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_6BindingSource, "upall_val", True))
-        Me.subeme_chi_edu_all_upval_label6.Location = New System.Drawing.Point(3, 30)
-        Me.subeme_chi_edu_all_upval_label6.Name = "subeme_chi_edu_all_upval_label6"
-        Me.subeme_chi_edu_all_upval_label6.Size = New System.Drawing.Size(80, 12)
-        Me.subeme_chi_edu_all_upval_label6.TabIndex = 1
-        '
-        'subeme_chi_edu5
-        '
-        Me.subeme_chi_edu5.Controls.Add(Me.subeme_chi_edu_grade_label5)
-        Me.subeme_chi_edu5.Controls.Add(Me.subeme_chi_edu_year_label5)
-        Me.subeme_chi_edu5.Controls.Add(Me.subeme_chi_edu_year_text5)
-        Me.subeme_chi_edu5.Controls.Add(Me.subeme_chi_edu_status_label5)
-        Me.subeme_chi_edu5.Controls.Add(Me.subeme_chi_edu_status_combo5)
-        Me.subeme_chi_edu5.Controls.Add(Me.subeme_chi_edu_fs_age_label5)
-        Me.subeme_chi_edu5.Controls.Add(Me.subeme_chi_edu_age_label5)
-        Me.subeme_chi_edu5.Controls.Add(Me.subeme_chi_edu_fsno_label5)
-        Me.subeme_chi_edu5.Controls.Add(Me.subeme_chi_edu_fsno_text5)
-        Me.subeme_chi_edu5.Controls.Add(Me.subeme_chi_edu_school_val_panel5)
-        Me.subeme_chi_edu5.Controls.Add(Me.subeme_chi_edu_school_type_panel5)
-        Me.subeme_chi_edu5.Controls.Add(Me.subeme_chi_edu_all_val_panel5)
-        Me.subeme_chi_edu5.Location = New System.Drawing.Point(6, 422)
-        Me.subeme_chi_edu5.Name = "subeme_chi_edu5"
-        Me.subeme_chi_edu5.Size = New System.Drawing.Size(951, 124)
-        Me.subeme_chi_edu5.TabIndex = 5
-        '
-        'subeme_chi_edu_grade_label5
-        '
-        Me.subeme_chi_edu_grade_label5.AutoSize = True
-        Me.subeme_chi_edu_grade_label5.Location = New System.Drawing.Point(413, 8)
-        Me.subeme_chi_edu_grade_label5.Name = "subeme_chi_edu_grade_label5"
-        Me.subeme_chi_edu_grade_label5.Size = New System.Drawing.Size(30, 12)
-        Me.subeme_chi_edu_grade_label5.TabIndex = 0
-        Me.subeme_chi_edu_grade_label5.Text = "年生"
-        '
-        'subeme_chi_edu_year_label5
-        '
-        Me.subeme_chi_edu_year_label5.AutoSize = True
-        Me.subeme_chi_edu_year_label5.Location = New System.Drawing.Point(351, 8)
-        Me.subeme_chi_edu_year_label5.Name = "subeme_chi_edu_year_label5"
-        Me.subeme_chi_edu_year_label5.Size = New System.Drawing.Size(30, 12)
-        Me.subeme_chi_edu_year_label5.TabIndex = 1
-        Me.subeme_chi_edu_year_label5.Text = "学年"
-        '
-        'subeme_chi_edu_year_text5
-        '
-        Me.subeme_chi_edu_year_text5.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_5BindingSource, "sch_status_grade", True))
-        Me.subeme_chi_edu_year_text5.Location = New System.Drawing.Point(387, 8)
-        Me.subeme_chi_edu_year_text5.Name = "subeme_chi_edu_year_text5"
-        Me.subeme_chi_edu_year_text5.Size = New System.Drawing.Size(20, 12)
-        Me.subeme_chi_edu_year_text5.TabIndex = 2
-        '
-        'subeme_chi_edu_status_label5
-        '
-        Me.subeme_chi_edu_status_label5.AutoSize = True
-        Me.subeme_chi_edu_status_label5.Location = New System.Drawing.Point(229, 8)
-        Me.subeme_chi_edu_status_label5.Name = "subeme_chi_edu_status_label5"
-        Me.subeme_chi_edu_status_label5.Size = New System.Drawing.Size(50, 12)
-        Me.subeme_chi_edu_status_label5.TabIndex = 3
-        Me.subeme_chi_edu_status_label5.Text = "就学状況"
-        '
-        'subeme_chi_edu_status_combo5
-        '
-        Me.subeme_chi_edu_status_combo5.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_5BindingSource, "sch_status_mno", True))
-        Me.subeme_chi_edu_status_combo5.Location = New System.Drawing.Point(285, 8)
-        Me.subeme_chi_edu_status_combo5.Name = "subeme_chi_edu_status_combo5"
-        Me.subeme_chi_edu_status_combo5.Size = New System.Drawing.Size(60, 12)
-        Me.subeme_chi_edu_status_combo5.TabIndex = 4
-        '
-        'subeme_chi_edu_fs_age_label5
-        '
-        Me.subeme_chi_edu_fs_age_label5.AutoSize = True
-        Me.subeme_chi_edu_fs_age_label5.Location = New System.Drawing.Point(183, 8)
-        Me.subeme_chi_edu_fs_age_label5.Name = "subeme_chi_edu_fs_age_label5"
-        Me.subeme_chi_edu_fs_age_label5.Size = New System.Drawing.Size(40, 12)
-        Me.subeme_chi_edu_fs_age_label5.TabIndex = 5
-        '
-        'subeme_chi_edu_age_label5
-        '
-        Me.subeme_chi_edu_age_label5.AutoSize = True
-        Me.subeme_chi_edu_age_label5.Location = New System.Drawing.Point(147, 8)
-        Me.subeme_chi_edu_age_label5.Name = "subeme_chi_edu_age_label5"
-        Me.subeme_chi_edu_age_label5.Size = New System.Drawing.Size(30, 12)
-        Me.subeme_chi_edu_age_label5.TabIndex = 6
-        Me.subeme_chi_edu_age_label5.Text = "年齢"
-        '
-        'subeme_chi_edu_fsno_label5
-        '
-        Me.subeme_chi_edu_fsno_label5.AutoSize = True
-        Me.subeme_chi_edu_fsno_label5.Location = New System.Drawing.Point(5, 8)
-        Me.subeme_chi_edu_fsno_label5.Name = "subeme_chi_edu_fsno_label5"
-        Me.subeme_chi_edu_fsno_label5.Size = New System.Drawing.Size(40, 12)
-        Me.subeme_chi_edu_fsno_label5.TabIndex = 7
-        Me.subeme_chi_edu_fsno_label5.Text = "お子様"
-        '
-        'subeme_chi_edu_fsno_text5
-        '
-        Me.subeme_chi_edu_fsno_text5.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_5BindingSource, "child_edu_fs_no", True))
-        Me.subeme_chi_edu_fsno_text5.Location = New System.Drawing.Point(51, 8)
-        Me.subeme_chi_edu_fsno_text5.Name = "subeme_chi_edu_fsno_text5"
-        Me.subeme_chi_edu_fsno_text5.Size = New System.Drawing.Size(90, 12)
-        Me.subeme_chi_edu_fsno_text5.TabIndex = 8
-        '
-        'subeme_chi_edu_school_val_panel5
-        '
-        Me.subeme_chi_edu_school_val_panel5.Controls.Add(Me.subeme_chi_edu_kind_school_val5)
-        Me.subeme_chi_edu_school_val_panel5.Controls.Add(Me.subeme_chi_edu_colleges_val_label5)
-        Me.subeme_chi_edu_school_val_panel5.Controls.Add(Me.subeme_chi_edu_college_val_det_btn5)
-        Me.subeme_chi_edu_school_val_panel5.Controls.Add(Me.subeme_chi_edu_college_val_label5)
-        Me.subeme_chi_edu_school_val_panel5.Controls.Add(Me.subeme_chi_edu_high_val_det_btn5)
-        Me.subeme_chi_edu_school_val_panel5.Controls.Add(Me.subeme_chi_edu_high_val_label5)
-        Me.subeme_chi_edu_school_val_panel5.Controls.Add(Me.subeme_chi_edu_mid_val_det_btn5)
-        Me.subeme_chi_edu_school_val_panel5.Controls.Add(Me.subeme_chi_edu_mid_val_label5)
-        Me.subeme_chi_edu_school_val_panel5.Controls.Add(Me.subeme_chi_edu_ele_val_det_btn5)
-        Me.subeme_chi_edu_school_val_panel5.Controls.Add(Me.subeme_chi_edu_ele_val_label5)
-        Me.subeme_chi_edu_school_val_panel5.Controls.Add(Me.subeme_chi_edu_kind_val_det_btn5)
-        Me.subeme_chi_edu_school_val_panel5.Controls.Add(Me.subeme_chi_edu_kind_val_label5)
-        Me.subeme_chi_edu_school_val_panel5.Controls.Add(Me.subeme_chi_edu_school_val_label5)
-        Me.subeme_chi_edu_school_val_panel5.Controls.Add(Me.subeme_chi_edu_all_val_label5)
-        Me.subeme_chi_edu_school_val_panel5.Controls.Add(Me.subeme_chi_edu_ele_school_val5)
-        Me.subeme_chi_edu_school_val_panel5.Controls.Add(Me.subeme_chi_edu_mid_school_val5)
-        Me.subeme_chi_edu_school_val_panel5.Controls.Add(Me.subeme_chi_edu_high_school_val5)
-        Me.subeme_chi_edu_school_val_panel5.Controls.Add(Me.subeme_chi_edu_college_school_val5)
-        Me.subeme_chi_edu_school_val_panel5.Controls.Add(Me.subeme_chi_edu_school_test_val_btn5)
-        Me.subeme_chi_edu_school_val_panel5.Location = New System.Drawing.Point(3, 74)
-        Me.subeme_chi_edu_school_val_panel5.Name = "subeme_chi_edu_school_val_panel5"
-        Me.subeme_chi_edu_school_val_panel5.Size = New System.Drawing.Size(845, 46)
-        Me.subeme_chi_edu_school_val_panel5.TabIndex = 9
-        '
-        'subeme_chi_edu_kind_school_val5
-        '
-        Me.subeme_chi_edu_kind_school_val5.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_5BindingSource, "kind_school_val", True))
-        Me.subeme_chi_edu_kind_school_val5.Location = New System.Drawing.Point(70, 19)
-        Me.subeme_chi_edu_kind_school_val5.Name = "subeme_chi_edu_kind_school_val5"
-        Me.subeme_chi_edu_kind_school_val5.Size = New System.Drawing.Size(58, 19)
-        Me.subeme_chi_edu_kind_school_val5.TabIndex = 0
-        '
-        'subeme_chi_edu_colleges_val_label5
-        '
-        Me.subeme_chi_edu_colleges_val_label5.AutoSize = True
-        Me.subeme_chi_edu_colleges_val_label5.Location = New System.Drawing.Point(620, 3)
-        Me.subeme_chi_edu_colleges_val_label5.Name = "subeme_chi_edu_colleges_val_label5"
-        Me.subeme_chi_edu_colleges_val_label5.Size = New System.Drawing.Size(100, 12)
-        Me.subeme_chi_edu_colleges_val_label5.TabIndex = 1
-        Me.subeme_chi_edu_colleges_val_label5.Text = "大学等"
-        '
-        'subeme_chi_edu_college_val_det_btn5
-        '
-        Me.subeme_chi_edu_college_val_det_btn5.Location = New System.Drawing.Point(570, 18)
-        Me.subeme_chi_edu_college_val_det_btn5.Name = "subeme_chi_edu_college_val_det_btn5"
-        Me.subeme_chi_edu_college_val_det_btn5.Size = New System.Drawing.Size(40, 21)
-        Me.subeme_chi_edu_college_val_det_btn5.TabIndex = 2
-        Me.subeme_chi_edu_college_val_det_btn5.Text = "詳細"
-        Me.subeme_chi_edu_college_val_det_btn5.UseVisualStyleBackColor = True
-        '
-        'subeme_chi_edu_college_val_label5
-        '
-        Me.subeme_chi_edu_college_val_label5.AutoSize = True
-        Me.subeme_chi_edu_college_val_label5.Location = New System.Drawing.Point(510, 3)
-        Me.subeme_chi_edu_college_val_label5.Name = "subeme_chi_edu_college_val_label5"
-        Me.subeme_chi_edu_college_val_label5.Size = New System.Drawing.Size(100, 12)
-        Me.subeme_chi_edu_college_val_label5.TabIndex = 3
-        Me.subeme_chi_edu_college_val_label5.Text = "大学"
-        '
-        'subeme_chi_edu_high_val_det_btn5
-        '
-        Me.subeme_chi_edu_high_val_det_btn5.Location = New System.Drawing.Point(460, 18)
-        Me.subeme_chi_edu_high_val_det_btn5.Name = "subeme_chi_edu_high_val_det_btn5"
-        Me.subeme_chi_edu_high_val_det_btn5.Size = New System.Drawing.Size(40, 21)
-        Me.subeme_chi_edu_high_val_det_btn5.TabIndex = 4
-        Me.subeme_chi_edu_high_val_det_btn5.Text = "詳細"
-        Me.subeme_chi_edu_high_val_det_btn5.UseVisualStyleBackColor = True
-        '
-        'subeme_chi_edu_high_val_label5
-        '
-        Me.subeme_chi_edu_high_val_label5.AutoSize = True
-        Me.subeme_chi_edu_high_val_label5.Location = New System.Drawing.Point(400, 3)
-        Me.subeme_chi_edu_high_val_label5.Name = "subeme_chi_edu_high_val_label5"
-        Me.subeme_chi_edu_high_val_label5.Size = New System.Drawing.Size(100, 12)
-        Me.subeme_chi_edu_high_val_label5.TabIndex = 5
-        Me.subeme_chi_edu_high_val_label5.Text = "高校"
-        '
-        'subeme_chi_edu_mid_val_det_btn5
-        '
-        Me.subeme_chi_edu_mid_val_det_btn5.Location = New System.Drawing.Point(350, 18)
-        Me.subeme_chi_edu_mid_val_det_btn5.Name = "subeme_chi_edu_mid_val_det_btn5"
-        Me.subeme_chi_edu_mid_val_det_btn5.Size = New System.Drawing.Size(40, 21)
-        Me.subeme_chi_edu_mid_val_det_btn5.TabIndex = 6
-        Me.subeme_chi_edu_mid_val_det_btn5.Text = "詳細"
-        Me.subeme_chi_edu_mid_val_det_btn5.UseVisualStyleBackColor = True
-        '
-        'subeme_chi_edu_mid_val_label5
-        '
-        Me.subeme_chi_edu_mid_val_label5.AutoSize = True
-        Me.subeme_chi_edu_mid_val_label5.Location = New System.Drawing.Point(290, 3)
-        Me.subeme_chi_edu_mid_val_label5.Name = "subeme_chi_edu_mid_val_label5"
-        Me.subeme_chi_edu_mid_val_label5.Size = New System.Drawing.Size(100, 12)
-        Me.subeme_chi_edu_mid_val_label5.TabIndex = 7
-        Me.subeme_chi_edu_mid_val_label5.Text = "中学校"
-        '
-        'subeme_chi_edu_ele_val_det_btn5
-        '
-        Me.subeme_chi_edu_ele_val_det_btn5.Location = New System.Drawing.Point(240, 18)
-        Me.subeme_chi_edu_ele_val_det_btn5.Name = "subeme_chi_edu_ele_val_det_btn5"
-        Me.subeme_chi_edu_ele_val_det_btn5.Size = New System.Drawing.Size(40, 21)
-        Me.subeme_chi_edu_ele_val_det_btn5.TabIndex = 8
-        Me.subeme_chi_edu_ele_val_det_btn5.Text = "詳細"
-        Me.subeme_chi_edu_ele_val_det_btn5.UseVisualStyleBackColor = True
-        '
-        'subeme_chi_edu_ele_val_label5
-        '
-        Me.subeme_chi_edu_ele_val_label5.AutoSize = True
-        Me.subeme_chi_edu_ele_val_label5.Location = New System.Drawing.Point(180, 3)
-        Me.subeme_chi_edu_ele_val_label5.Name = "subeme_chi_edu_ele_val_label5"
-        Me.subeme_chi_edu_ele_val_label5.Size = New System.Drawing.Size(100, 12)
-        Me.subeme_chi_edu_ele_val_label5.TabIndex = 9
-        Me.subeme_chi_edu_ele_val_label5.Text = "小学校"
-        '
-        'subeme_chi_edu_kind_val_det_btn5
-        '
-        Me.subeme_chi_edu_kind_val_det_btn5.Location = New System.Drawing.Point(130, 18)
-        Me.subeme_chi_edu_kind_val_det_btn5.Name = "subeme_chi_edu_kind_val_det_btn5"
-        Me.subeme_chi_edu_kind_val_det_btn5.Size = New System.Drawing.Size(40, 21)
-        Me.subeme_chi_edu_kind_val_det_btn5.TabIndex = 10
-        Me.subeme_chi_edu_kind_val_det_btn5.Text = "詳細"
-        Me.subeme_chi_edu_kind_val_det_btn5.UseVisualStyleBackColor = True
-        '
-        'subeme_chi_edu_kind_val_label5
-        '
-        Me.subeme_chi_edu_kind_val_label5.AutoSize = True
-        Me.subeme_chi_edu_kind_val_label5.Location = New System.Drawing.Point(70, 3)
-        Me.subeme_chi_edu_kind_val_label5.Name = "subeme_chi_edu_kind_val_label5"
-        Me.subeme_chi_edu_kind_val_label5.Size = New System.Drawing.Size(100, 12)
-        Me.subeme_chi_edu_kind_val_label5.TabIndex = 11
-        Me.subeme_chi_edu_kind_val_label5.Text = "幼稚園"
-        '
-        'subeme_chi_edu_school_val_label5
-        '
-        Me.subeme_chi_edu_school_val_label5.AutoSize = True
-        Me.subeme_chi_edu_school_val_label5.Location = New System.Drawing.Point(5, 24)
-        Me.subeme_chi_edu_school_val_label5.Name = "subeme_chi_edu_school_val_label5"
-        Me.subeme_chi_edu_school_val_label5.Size = New System.Drawing.Size(60, 12)
-        Me.subeme_chi_edu_school_val_label5.TabIndex = 12
-        Me.subeme_chi_edu_school_val_label5.Text = "教育費"
-        '
-        'subeme_chi_edu_all_val_label5
-        '
-        Me.subeme_chi_edu_all_val_label5.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_5BindingSource, "all_val", True))
-        Me.subeme_chi_edu_all_val_label5.Location = New System.Drawing.Point(3, 17)
-        Me.subeme_chi_edu_all_val_label5.Name = "subeme_chi_edu_all_val_label5"
-        Me.subeme_chi_edu_all_val_label5.Size = New System.Drawing.Size(80, 12)
-        Me.subeme_chi_edu_all_val_label5.TabIndex = 13
-        '
-        'subeme_chi_edu_ele_school_val5
-        '
-        Me.subeme_chi_edu_ele_school_val5.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_5BindingSource, "ele_school_val", True))
-        Me.subeme_chi_edu_ele_school_val5.Location = New System.Drawing.Point(180, 19)
-        Me.subeme_chi_edu_ele_school_val5.Name = "subeme_chi_edu_ele_school_val5"
-        Me.subeme_chi_edu_ele_school_val5.Size = New System.Drawing.Size(58, 19)
-        Me.subeme_chi_edu_ele_school_val5.TabIndex = 14
-        '
-        'subeme_chi_edu_mid_school_val5
-        '
-        Me.subeme_chi_edu_mid_school_val5.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_5BindingSource, "mid_school_val", True))
-        Me.subeme_chi_edu_mid_school_val5.Location = New System.Drawing.Point(290, 19)
-        Me.subeme_chi_edu_mid_school_val5.Name = "subeme_chi_edu_mid_school_val5"
-        Me.subeme_chi_edu_mid_school_val5.Size = New System.Drawing.Size(58, 19)
-        Me.subeme_chi_edu_mid_school_val5.TabIndex = 15
-        '
-        'subeme_chi_edu_high_school_val5
-        '
-        Me.subeme_chi_edu_high_school_val5.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_5BindingSource, "high_school_val", True))
-        Me.subeme_chi_edu_high_school_val5.Location = New System.Drawing.Point(400, 19)
-        Me.subeme_chi_edu_high_school_val5.Name = "subeme_chi_edu_high_school_val5"
-        Me.subeme_chi_edu_high_school_val5.Size = New System.Drawing.Size(58, 19)
-        Me.subeme_chi_edu_high_school_val5.TabIndex = 16
-        '
-        'subeme_chi_edu_college_school_val5
-        '
-        Me.subeme_chi_edu_college_school_val5.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_5BindingSource, "univ_school_val", True))
-        Me.subeme_chi_edu_college_school_val5.Location = New System.Drawing.Point(510, 19)
-        Me.subeme_chi_edu_college_school_val5.Name = "subeme_chi_edu_college_school_val5"
-        Me.subeme_chi_edu_college_school_val5.Size = New System.Drawing.Size(58, 19)
-        Me.subeme_chi_edu_college_school_val5.TabIndex = 17
-        '
-        'subeme_chi_edu_school_test_val_btn5
-        '
-        Me.subeme_chi_edu_school_test_val_btn5.Location = New System.Drawing.Point(620, 17)
-        Me.subeme_chi_edu_school_test_val_btn5.Name = "subeme_chi_edu_school_test_val_btn5"
-        Me.subeme_chi_edu_school_test_val_btn5.Size = New System.Drawing.Size(100, 23)
-        Me.subeme_chi_edu_school_test_val_btn5.TabIndex = 18
-        Me.subeme_chi_edu_school_test_val_btn5.Text = "教育費参考資料"
-        Me.subeme_chi_edu_school_test_val_btn5.UseVisualStyleBackColor = True
-        '
-        'subeme_chi_edu_school_type_panel5
-        '
-        Me.subeme_chi_edu_school_type_panel5.Controls.Add(Me.subeme_chi_edu_area_mno5)
-        Me.subeme_chi_edu_school_type_panel5.Controls.Add(Me.subeme_chi_edu_area_label5)
-        Me.subeme_chi_edu_school_type_panel5.Controls.Add(Me.subeme_chi_edu_study_mno5)
-        Me.subeme_chi_edu_school_type_panel5.Controls.Add(Me.subeme_chi_edu_colleges_label5)
-        Me.subeme_chi_edu_school_type_panel5.Controls.Add(Me.subeme_chi_edu_college_mno5)
-        Me.subeme_chi_edu_school_type_panel5.Controls.Add(Me.subeme_chi_edu_high_school_mno5)
-        Me.subeme_chi_edu_school_type_panel5.Controls.Add(Me.subeme_chi_edu_mid_school_mno5)
-        Me.subeme_chi_edu_school_type_panel5.Controls.Add(Me.subeme_chi_edu_ele_school_mno5)
-        Me.subeme_chi_edu_school_type_panel5.Controls.Add(Me.subeme_chi_edu_kind_school_mno5)
-        Me.subeme_chi_edu_school_type_panel5.Controls.Add(Me.subeme_chi_edu_school_type_label5)
-        Me.subeme_chi_edu_school_type_panel5.Controls.Add(Me.subeme_chi_edu_college_label5)
-        Me.subeme_chi_edu_school_type_panel5.Controls.Add(Me.subeme_chi_edu_high_school_label5)
-        Me.subeme_chi_edu_school_type_panel5.Controls.Add(Me.subeme_chi_edu_mid_school_label5)
-        Me.subeme_chi_edu_school_type_panel5.Controls.Add(Me.subeme_chi_edu_ele_school_label5)
-        Me.subeme_chi_edu_school_type_panel5.Controls.Add(Me.subeme_chi_edu_kind_school_label5)
-        Me.subeme_chi_edu_school_type_panel5.Location = New System.Drawing.Point(3, 26)
-        Me.subeme_chi_edu_school_type_panel5.Name = "subeme_chi_edu_school_type_panel5"
-        Me.subeme_chi_edu_school_type_panel5.Size = New System.Drawing.Size(941, 46)
-        Me.subeme_chi_edu_school_type_panel5.TabIndex = 10
-        '
-        'subeme_chi_edu_area_mno5
-        '
-        Me.subeme_chi_edu_area_mno5.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl2_5BindingSource, "area_mno", True))
-        Me.subeme_chi_edu_area_mno5.DataSource = Me.Areamst42BindingSource
-        Me.subeme_chi_edu_area_mno5.DisplayMember = "area_name"
-        Me.subeme_chi_edu_area_mno5.FormattingEnabled = True
-        Me.subeme_chi_edu_area_mno5.Location = New System.Drawing.Point(730, 19)
-        Me.subeme_chi_edu_area_mno5.Name = "subeme_chi_edu_area_mno5"
-        Me.subeme_chi_edu_area_mno5.Size = New System.Drawing.Size(100, 20)
-        Me.subeme_chi_edu_area_mno5.TabIndex = 0
-        Me.subeme_chi_edu_area_mno5.ValueMember = "area_name"
-        '
-        'subeme_chi_edu_area_label5
-        '
-        Me.subeme_chi_edu_area_label5.AutoSize = True
-        Me.subeme_chi_edu_area_label5.Location = New System.Drawing.Point(730, 3)
-        Me.subeme_chi_edu_area_label5.Name = "subeme_chi_edu_area_label5"
-        Me.subeme_chi_edu_area_label5.Size = New System.Drawing.Size(100, 12)
-        Me.subeme_chi_edu_area_label5.TabIndex = 1
-        Me.subeme_chi_edu_area_label5.Text = "住まい"
-        '
-        'subeme_chi_edu_study_mno5
-        '
-        Me.subeme_chi_edu_study_mno5.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl2_5BindingSource, "study_mno", True))
-        Me.subeme_chi_edu_study_mno5.DataSource = Me.Studymst42BindingSource
-        Me.subeme_chi_edu_study_mno5.DisplayMember = "study_name"
-        Me.subeme_chi_edu_study_mno5.FormattingEnabled = True
-        Me.subeme_chi_edu_study_mno5.Location = New System.Drawing.Point(620, 19)
-        Me.subeme_chi_edu_study_mno5.Name = "subeme_chi_edu_study_mno5"
-        Me.subeme_chi_edu_study_mno5.Size = New System.Drawing.Size(100, 20)
-        Me.subeme_chi_edu_study_mno5.TabIndex = 2
-        Me.subeme_chi_edu_study_mno5.ValueMember = "study_name"
-        '
-        'subeme_chi_edu_colleges_label5
-        '
-        Me.subeme_chi_edu_colleges_label5.AutoSize = True
-        Me.subeme_chi_edu_colleges_label5.Location = New System.Drawing.Point(620, 3)
-        Me.subeme_chi_edu_colleges_label5.Name = "subeme_chi_edu_colleges_label5"
-        Me.subeme_chi_edu_colleges_label5.Size = New System.Drawing.Size(100, 12)
-        Me.subeme_chi_edu_colleges_label5.TabIndex = 3
-        Me.subeme_chi_edu_colleges_label5.Text = "学部"
-        '
-        'subeme_chi_edu_college_mno5
-        '
-        Me.subeme_chi_edu_college_mno5.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl2_5BindingSource, "collenge_mno", True))
-        Me.subeme_chi_edu_college_mno5.DataSource = Me.Collengemst42BindingSource
-        Me.subeme_chi_edu_college_mno5.DisplayMember = "collenge_name"
-        Me.subeme_chi_edu_college_mno5.FormattingEnabled = True
-        Me.subeme_chi_edu_college_mno5.Location = New System.Drawing.Point(510, 19)
-        Me.subeme_chi_edu_college_mno5.Name = "subeme_chi_edu_college_mno5"
-        Me.subeme_chi_edu_college_mno5.Size = New System.Drawing.Size(100, 20)
-        Me.subeme_chi_edu_college_mno5.TabIndex = 4
-        Me.subeme_chi_edu_college_mno5.ValueMember = "collenge_name"
-        '
-        'subeme_chi_edu_high_school_mno5
-        '
-        Me.subeme_chi_edu_high_school_mno5.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl2_5BindingSource, "high_school_mno", True))
-        Me.subeme_chi_edu_high_school_mno5.DataSource = Me.Schoolmstse4BindingSource
-        Me.subeme_chi_edu_high_school_mno5.DisplayMember = "school_name"
-        Me.subeme_chi_edu_high_school_mno5.FormattingEnabled = True
-        Me.subeme_chi_edu_high_school_mno5.Location = New System.Drawing.Point(400, 19)
-        Me.subeme_chi_edu_high_school_mno5.Name = "subeme_chi_edu_high_school_mno5"
-        Me.subeme_chi_edu_high_school_mno5.Size = New System.Drawing.Size(100, 20)
-        Me.subeme_chi_edu_high_school_mno5.TabIndex = 5
-        Me.subeme_chi_edu_high_school_mno5.ValueMember = "school_name"
-        '
-        'subeme_chi_edu_mid_school_mno5
-        '
-        Me.subeme_chi_edu_mid_school_mno5.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl2_5BindingSource, "mid_school_mno", True))
-        Me.subeme_chi_edu_mid_school_mno5.DataSource = Me.Schoolmstse41BindingSource
-        Me.subeme_chi_edu_mid_school_mno5.DisplayMember = "school_name"
-        Me.subeme_chi_edu_mid_school_mno5.FormattingEnabled = True
-        Me.subeme_chi_edu_mid_school_mno5.Location = New System.Drawing.Point(290, 19)
-        Me.subeme_chi_edu_mid_school_mno5.Name = "subeme_chi_edu_mid_school_mno5"
-        Me.subeme_chi_edu_mid_school_mno5.Size = New System.Drawing.Size(100, 20)
-        Me.subeme_chi_edu_mid_school_mno5.TabIndex = 6
-        Me.subeme_chi_edu_mid_school_mno5.ValueMember = "school_name"
-        '
-        'subeme_chi_edu_ele_school_mno5
-        '
-        Me.subeme_chi_edu_ele_school_mno5.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl2_5BindingSource, "ele_school_mno", True))
-        Me.subeme_chi_edu_ele_school_mno5.DataSource = Me.Schoolmstse42BindingSource
-        Me.subeme_chi_edu_ele_school_mno5.DisplayMember = "school_name"
-        Me.subeme_chi_edu_ele_school_mno5.FormattingEnabled = True
-        Me.subeme_chi_edu_ele_school_mno5.Location = New System.Drawing.Point(180, 19)
-        Me.subeme_chi_edu_ele_school_mno5.Name = "subeme_chi_edu_ele_school_mno5"
-        Me.subeme_chi_edu_ele_school_mno5.Size = New System.Drawing.Size(100, 20)
-        Me.subeme_chi_edu_ele_school_mno5.TabIndex = 7
-        Me.subeme_chi_edu_ele_school_mno5.ValueMember = "school_name"
-        '
-        'subeme_chi_edu_kind_school_mno5
-        '
-        Me.subeme_chi_edu_kind_school_mno5.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl2_5BindingSource, "kind_school_mno", True))
-        Me.subeme_chi_edu_kind_school_mno5.DataSource = Me.Schoolmstse43BindingSource
-        Me.subeme_chi_edu_kind_school_mno5.DisplayMember = "school_name"
-        Me.subeme_chi_edu_kind_school_mno5.FormattingEnabled = True
-        Me.subeme_chi_edu_kind_school_mno5.Location = New System.Drawing.Point(70, 19)
-        Me.subeme_chi_edu_kind_school_mno5.Name = "subeme_chi_edu_kind_school_mno5"
-        Me.subeme_chi_edu_kind_school_mno5.Size = New System.Drawing.Size(100, 20)
-        Me.subeme_chi_edu_kind_school_mno5.TabIndex = 8
-        Me.subeme_chi_edu_kind_school_mno5.ValueMember = "school_name"
-        '
-        'subeme_chi_edu_school_type_label5
-        '
-        Me.subeme_chi_edu_school_type_label5.AutoSize = True
-        Me.subeme_chi_edu_school_type_label5.Location = New System.Drawing.Point(5, 24)
-        Me.subeme_chi_edu_school_type_label5.Name = "subeme_chi_edu_school_type_label5"
-        Me.subeme_chi_edu_school_type_label5.Size = New System.Drawing.Size(60, 12)
-        Me.subeme_chi_edu_school_type_label5.TabIndex = 9
-        Me.subeme_chi_edu_school_type_label5.Text = "学校種別"
-        '
-        'subeme_chi_edu_college_label5
-        '
-        Me.subeme_chi_edu_college_label5.AutoSize = True
-        Me.subeme_chi_edu_college_label5.Location = New System.Drawing.Point(510, 3)
-        Me.subeme_chi_edu_college_label5.Name = "subeme_chi_edu_college_label5"
-        Me.subeme_chi_edu_college_label5.Size = New System.Drawing.Size(100, 12)
-        Me.subeme_chi_edu_college_label5.TabIndex = 10
-        Me.subeme_chi_edu_college_label5.Text = "大学"
-        '
-        'subeme_chi_edu_high_school_label5
-        '
-        Me.subeme_chi_edu_high_school_label5.AutoSize = True
-        Me.subeme_chi_edu_high_school_label5.Location = New System.Drawing.Point(400, 3)
-        Me.subeme_chi_edu_high_school_label5.Name = "subeme_chi_edu_high_school_label5"
-        Me.subeme_chi_edu_high_school_label5.Size = New System.Drawing.Size(100, 12)
-        Me.subeme_chi_edu_high_school_label5.TabIndex = 11
-        Me.subeme_chi_edu_high_school_label5.Text = "高校"
-        '
-        'subeme_chi_edu_mid_school_label5
-        '
-        Me.subeme_chi_edu_mid_school_label5.AutoSize = True
-        Me.subeme_chi_edu_mid_school_label5.Location = New System.Drawing.Point(290, 3)
-        Me.subeme_chi_edu_mid_school_label5.Name = "subeme_chi_edu_mid_school_label5"
-        Me.subeme_chi_edu_mid_school_label5.Size = New System.Drawing.Size(100, 12)
-        Me.subeme_chi_edu_mid_school_label5.TabIndex = 12
-        Me.subeme_chi_edu_mid_school_label5.Text = "中学校"
-        '
-        'subeme_chi_edu_ele_school_label5
-        '
-        Me.subeme_chi_edu_ele_school_label5.AutoSize = True
-        Me.subeme_chi_edu_ele_school_label5.Location = New System.Drawing.Point(180, 3)
-        Me.subeme_chi_edu_ele_school_label5.Name = "subeme_chi_edu_ele_school_label5"
-        Me.subeme_chi_edu_ele_school_label5.Size = New System.Drawing.Size(100, 12)
-        Me.subeme_chi_edu_ele_school_label5.TabIndex = 13
-        Me.subeme_chi_edu_ele_school_label5.Text = "小学校"
-        '
-        'subeme_chi_edu_kind_school_label5
-        '
-        Me.subeme_chi_edu_kind_school_label5.AutoSize = True
-        Me.subeme_chi_edu_kind_school_label5.Location = New System.Drawing.Point(70, 3)
-        Me.subeme_chi_edu_kind_school_label5.Name = "subeme_chi_edu_kind_school_label5"
-        Me.subeme_chi_edu_kind_school_label5.Size = New System.Drawing.Size(100, 12)
-        Me.subeme_chi_edu_kind_school_label5.TabIndex = 14
-        Me.subeme_chi_edu_kind_school_label5.Text = "幼稚園"
-        '
-        'subeme_chi_edu_all_val_panel5
-        '
-        Me.subeme_chi_edu_all_val_panel5.Controls.Add(Me.subeme_chi_edu_all_vals_label5)
-        Me.subeme_chi_edu_all_val_panel5.Controls.Add(Me.subeme_chi_edu_all_upval_label5)
-        Me.subeme_chi_edu_all_val_panel5.Location = New System.Drawing.Point(851, 74)
-        Me.subeme_chi_edu_all_val_panel5.Name = "subeme_chi_edu_all_val_panel5"
-        Me.subeme_chi_edu_all_val_panel5.Size = New System.Drawing.Size(91, 46)
-        Me.subeme_chi_edu_all_val_panel5.TabIndex = 11
-        '
-        'subeme_chi_edu_all_vals_label5
-        '
-        Me.subeme_chi_edu_all_vals_label5.AutoSize = True
-        Me.subeme_chi_edu_all_vals_label5.Location = New System.Drawing.Point(3, 3)
-        Me.subeme_chi_edu_all_vals_label5.Name = "subeme_chi_edu_all_vals_label5"
-        Me.subeme_chi_edu_all_vals_label5.Size = New System.Drawing.Size(60, 12)
-        Me.subeme_chi_edu_all_vals_label5.TabIndex = 0
-        Me.subeme_chi_edu_all_vals_label5.Text = "合計金額"
-        '
-        'subeme_chi_edu_all_upval_label5
-        '
-        Me.subeme_chi_edu_all_upval_label5.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_5BindingSource, "upall_val", True))
-        Me.subeme_chi_edu_all_upval_label5.Location = New System.Drawing.Point(3, 30)
-        Me.subeme_chi_edu_all_upval_label5.Name = "subeme_chi_edu_all_upval_label5"
-        Me.subeme_chi_edu_all_upval_label5.Size = New System.Drawing.Size(80, 12)
-        Me.subeme_chi_edu_all_upval_label5.TabIndex = 1
-        '
-        'subeme_chi_edu4
-        '
-        Me.subeme_chi_edu4.Controls.Add(Me.subeme_chi_edu_grade_label4)
-        Me.subeme_chi_edu4.Controls.Add(Me.subeme_chi_edu_year_label4)
-        Me.subeme_chi_edu4.Controls.Add(Me.subeme_chi_edu_year_text4)
-        Me.subeme_chi_edu4.Controls.Add(Me.subeme_chi_edu_status_label4)
-        Me.subeme_chi_edu4.Controls.Add(Me.subeme_chi_edu_status_combo4)
-        Me.subeme_chi_edu4.Controls.Add(Me.subeme_chi_edu_fs_age_label4)
-        Me.subeme_chi_edu4.Controls.Add(Me.subeme_chi_edu_age_label4)
-        Me.subeme_chi_edu4.Controls.Add(Me.subeme_chi_edu_fsno_label4)
-        Me.subeme_chi_edu4.Controls.Add(Me.subeme_chi_edu_fsno_text4)
-        Me.subeme_chi_edu4.Controls.Add(Me.subeme_chi_edu_school_val_panel4)
-        Me.subeme_chi_edu4.Controls.Add(Me.subeme_chi_edu_school_type_panel4)
-        Me.subeme_chi_edu4.Controls.Add(Me.subeme_chi_edu_all_val_panel4)
-        Me.subeme_chi_edu4.Location = New System.Drawing.Point(6, 550)
-        Me.subeme_chi_edu4.Name = "subeme_chi_edu4"
-        Me.subeme_chi_edu4.Size = New System.Drawing.Size(951, 124)
-        Me.subeme_chi_edu4.TabIndex = 6
-        '
-        'subeme_chi_edu_grade_label4
-        '
-        Me.subeme_chi_edu_grade_label4.AutoSize = True
-        Me.subeme_chi_edu_grade_label4.Location = New System.Drawing.Point(413, 8)
-        Me.subeme_chi_edu_grade_label4.Name = "subeme_chi_edu_grade_label4"
-        Me.subeme_chi_edu_grade_label4.Size = New System.Drawing.Size(30, 12)
-        Me.subeme_chi_edu_grade_label4.TabIndex = 0
-        Me.subeme_chi_edu_grade_label4.Text = "年生"
-        '
-        'subeme_chi_edu_year_label4
-        '
-        Me.subeme_chi_edu_year_label4.AutoSize = True
-        Me.subeme_chi_edu_year_label4.Location = New System.Drawing.Point(351, 8)
-        Me.subeme_chi_edu_year_label4.Name = "subeme_chi_edu_year_label4"
-        Me.subeme_chi_edu_year_label4.Size = New System.Drawing.Size(30, 12)
-        Me.subeme_chi_edu_year_label4.TabIndex = 1
-        Me.subeme_chi_edu_year_label4.Text = "学年"
-        '
-        'subeme_chi_edu_year_text4
-        '
-        Me.subeme_chi_edu_year_text4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_4BindingSource, "sch_status_grade", True))
-        Me.subeme_chi_edu_year_text4.Location = New System.Drawing.Point(387, 8)
-        Me.subeme_chi_edu_year_text4.Name = "subeme_chi_edu_year_text4"
-        Me.subeme_chi_edu_year_text4.Size = New System.Drawing.Size(20, 12)
-        Me.subeme_chi_edu_year_text4.TabIndex = 2
-        '
-        'subeme_chi_edu_status_label4
-        '
-        Me.subeme_chi_edu_status_label4.AutoSize = True
-        Me.subeme_chi_edu_status_label4.Location = New System.Drawing.Point(229, 8)
-        Me.subeme_chi_edu_status_label4.Name = "subeme_chi_edu_status_label4"
-        Me.subeme_chi_edu_status_label4.Size = New System.Drawing.Size(50, 12)
-        Me.subeme_chi_edu_status_label4.TabIndex = 3
-        Me.subeme_chi_edu_status_label4.Text = "就学状況"
-        '
-        'subeme_chi_edu_status_combo4
-        '
-        Me.subeme_chi_edu_status_combo4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_4BindingSource, "sch_status_mno", True))
-        Me.subeme_chi_edu_status_combo4.Location = New System.Drawing.Point(285, 8)
-        Me.subeme_chi_edu_status_combo4.Name = "subeme_chi_edu_status_combo4"
-        Me.subeme_chi_edu_status_combo4.Size = New System.Drawing.Size(60, 12)
-        Me.subeme_chi_edu_status_combo4.TabIndex = 4
-        '
-        'subeme_chi_edu_fs_age_label4
-        '
-        Me.subeme_chi_edu_fs_age_label4.AutoSize = True
-        Me.subeme_chi_edu_fs_age_label4.Location = New System.Drawing.Point(183, 8)
-        Me.subeme_chi_edu_fs_age_label4.Name = "subeme_chi_edu_fs_age_label4"
-        Me.subeme_chi_edu_fs_age_label4.Size = New System.Drawing.Size(40, 12)
-        Me.subeme_chi_edu_fs_age_label4.TabIndex = 5
-        '
-        'subeme_chi_edu_age_label4
-        '
-        Me.subeme_chi_edu_age_label4.AutoSize = True
-        Me.subeme_chi_edu_age_label4.Location = New System.Drawing.Point(147, 8)
-        Me.subeme_chi_edu_age_label4.Name = "subeme_chi_edu_age_label4"
-        Me.subeme_chi_edu_age_label4.Size = New System.Drawing.Size(30, 12)
-        Me.subeme_chi_edu_age_label4.TabIndex = 6
-        Me.subeme_chi_edu_age_label4.Text = "年齢"
-        '
-        'subeme_chi_edu_fsno_label4
-        '
-        Me.subeme_chi_edu_fsno_label4.AutoSize = True
-        Me.subeme_chi_edu_fsno_label4.Location = New System.Drawing.Point(5, 8)
-        Me.subeme_chi_edu_fsno_label4.Name = "subeme_chi_edu_fsno_label4"
-        Me.subeme_chi_edu_fsno_label4.Size = New System.Drawing.Size(40, 12)
-        Me.subeme_chi_edu_fsno_label4.TabIndex = 7
-        Me.subeme_chi_edu_fsno_label4.Text = "お子様"
-        '
-        'subeme_chi_edu_fsno_text4
-        '
-        Me.subeme_chi_edu_fsno_text4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_4BindingSource, "child_edu_fs_no", True))
-        Me.subeme_chi_edu_fsno_text4.Location = New System.Drawing.Point(51, 8)
-        Me.subeme_chi_edu_fsno_text4.Name = "subeme_chi_edu_fsno_text4"
-        Me.subeme_chi_edu_fsno_text4.Size = New System.Drawing.Size(90, 12)
-        Me.subeme_chi_edu_fsno_text4.TabIndex = 8
-        '
-        'subeme_chi_edu_school_val_panel4
-        '
-        Me.subeme_chi_edu_school_val_panel4.Controls.Add(Me.subeme_chi_edu_kind_school_val4)
-        Me.subeme_chi_edu_school_val_panel4.Controls.Add(Me.subeme_chi_edu_colleges_val_label4)
-        Me.subeme_chi_edu_school_val_panel4.Controls.Add(Me.subeme_chi_edu_college_val_det_btn4)
-        Me.subeme_chi_edu_school_val_panel4.Controls.Add(Me.subeme_chi_edu_college_val_label4)
-        Me.subeme_chi_edu_school_val_panel4.Controls.Add(Me.subeme_chi_edu_high_val_det_btn4)
-        Me.subeme_chi_edu_school_val_panel4.Controls.Add(Me.subeme_chi_edu_high_val_label4)
-        Me.subeme_chi_edu_school_val_panel4.Controls.Add(Me.subeme_chi_edu_mid_val_det_btn4)
-        Me.subeme_chi_edu_school_val_panel4.Controls.Add(Me.subeme_chi_edu_mid_val_label4)
-        Me.subeme_chi_edu_school_val_panel4.Controls.Add(Me.subeme_chi_edu_ele_val_det_btn4)
-        Me.subeme_chi_edu_school_val_panel4.Controls.Add(Me.subeme_chi_edu_ele_val_label4)
-        Me.subeme_chi_edu_school_val_panel4.Controls.Add(Me.subeme_chi_edu_kind_val_det_btn4)
-        Me.subeme_chi_edu_school_val_panel4.Controls.Add(Me.subeme_chi_edu_kind_val_label4)
-        Me.subeme_chi_edu_school_val_panel4.Controls.Add(Me.subeme_chi_edu_school_val_label4)
-        Me.subeme_chi_edu_school_val_panel4.Controls.Add(Me.subeme_chi_edu_all_val_label4)
-        Me.subeme_chi_edu_school_val_panel4.Controls.Add(Me.subeme_chi_edu_ele_school_val4)
-        Me.subeme_chi_edu_school_val_panel4.Controls.Add(Me.subeme_chi_edu_mid_school_val4)
-        Me.subeme_chi_edu_school_val_panel4.Controls.Add(Me.subeme_chi_edu_high_school_val4)
-        Me.subeme_chi_edu_school_val_panel4.Controls.Add(Me.subeme_chi_edu_college_school_val4)
-        Me.subeme_chi_edu_school_val_panel4.Controls.Add(Me.subeme_chi_edu_school_test_val_btn4)
-        Me.subeme_chi_edu_school_val_panel4.Location = New System.Drawing.Point(3, 74)
-        Me.subeme_chi_edu_school_val_panel4.Name = "subeme_chi_edu_school_val_panel4"
-        Me.subeme_chi_edu_school_val_panel4.Size = New System.Drawing.Size(845, 46)
-        Me.subeme_chi_edu_school_val_panel4.TabIndex = 9
-        '
-        'subeme_chi_edu_kind_school_val4
-        '
-        Me.subeme_chi_edu_kind_school_val4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_4BindingSource, "kind_school_val", True))
-        Me.subeme_chi_edu_kind_school_val4.Location = New System.Drawing.Point(70, 19)
-        Me.subeme_chi_edu_kind_school_val4.Name = "subeme_chi_edu_kind_school_val4"
-        Me.subeme_chi_edu_kind_school_val4.Size = New System.Drawing.Size(58, 19)
-        Me.subeme_chi_edu_kind_school_val4.TabIndex = 0
-        '
-        'subeme_chi_edu_colleges_val_label4
-        '
-        Me.subeme_chi_edu_colleges_val_label4.AutoSize = True
-        Me.subeme_chi_edu_colleges_val_label4.Location = New System.Drawing.Point(620, 3)
-        Me.subeme_chi_edu_colleges_val_label4.Name = "subeme_chi_edu_colleges_val_label4"
-        Me.subeme_chi_edu_colleges_val_label4.Size = New System.Drawing.Size(100, 12)
-        Me.subeme_chi_edu_colleges_val_label4.TabIndex = 1
-        Me.subeme_chi_edu_colleges_val_label4.Text = "大学等"
-        '
-        'subeme_chi_edu_college_val_det_btn4
-        '
-        Me.subeme_chi_edu_college_val_det_btn4.Location = New System.Drawing.Point(570, 18)
-        Me.subeme_chi_edu_college_val_det_btn4.Name = "subeme_chi_edu_college_val_det_btn4"
-        Me.subeme_chi_edu_college_val_det_btn4.Size = New System.Drawing.Size(40, 21)
-        Me.subeme_chi_edu_college_val_det_btn4.TabIndex = 2
-        Me.subeme_chi_edu_college_val_det_btn4.Text = "詳細"
-        Me.subeme_chi_edu_college_val_det_btn4.UseVisualStyleBackColor = True
-        '
-        'subeme_chi_edu_college_val_label4
-        '
-        Me.subeme_chi_edu_college_val_label4.AutoSize = True
-        Me.subeme_chi_edu_college_val_label4.Location = New System.Drawing.Point(510, 3)
-        Me.subeme_chi_edu_college_val_label4.Name = "subeme_chi_edu_college_val_label4"
-        Me.subeme_chi_edu_college_val_label4.Size = New System.Drawing.Size(100, 12)
-        Me.subeme_chi_edu_college_val_label4.TabIndex = 3
-        Me.subeme_chi_edu_college_val_label4.Text = "大学"
-        '
-        'subeme_chi_edu_high_val_det_btn4
-        '
-        Me.subeme_chi_edu_high_val_det_btn4.Location = New System.Drawing.Point(460, 18)
-        Me.subeme_chi_edu_high_val_det_btn4.Name = "subeme_chi_edu_high_val_det_btn4"
-        Me.subeme_chi_edu_high_val_det_btn4.Size = New System.Drawing.Size(40, 21)
-        Me.subeme_chi_edu_high_val_det_btn4.TabIndex = 4
-        Me.subeme_chi_edu_high_val_det_btn4.Text = "詳細"
-        Me.subeme_chi_edu_high_val_det_btn4.UseVisualStyleBackColor = True
-        '
-        'subeme_chi_edu_high_val_label4
-        '
-        Me.subeme_chi_edu_high_val_label4.AutoSize = True
-        Me.subeme_chi_edu_high_val_label4.Location = New System.Drawing.Point(400, 3)
-        Me.subeme_chi_edu_high_val_label4.Name = "subeme_chi_edu_high_val_label4"
-        Me.subeme_chi_edu_high_val_label4.Size = New System.Drawing.Size(100, 12)
-        Me.subeme_chi_edu_high_val_label4.TabIndex = 5
-        Me.subeme_chi_edu_high_val_label4.Text = "高校"
-        '
-        'subeme_chi_edu_mid_val_det_btn4
-        '
-        Me.subeme_chi_edu_mid_val_det_btn4.Location = New System.Drawing.Point(350, 18)
-        Me.subeme_chi_edu_mid_val_det_btn4.Name = "subeme_chi_edu_mid_val_det_btn4"
-        Me.subeme_chi_edu_mid_val_det_btn4.Size = New System.Drawing.Size(40, 21)
-        Me.subeme_chi_edu_mid_val_det_btn4.TabIndex = 6
-        Me.subeme_chi_edu_mid_val_det_btn4.Text = "詳細"
-        Me.subeme_chi_edu_mid_val_det_btn4.UseVisualStyleBackColor = True
-        '
-        'subeme_chi_edu_mid_val_label4
-        '
-        Me.subeme_chi_edu_mid_val_label4.AutoSize = True
-        Me.subeme_chi_edu_mid_val_label4.Location = New System.Drawing.Point(290, 3)
-        Me.subeme_chi_edu_mid_val_label4.Name = "subeme_chi_edu_mid_val_label4"
-        Me.subeme_chi_edu_mid_val_label4.Size = New System.Drawing.Size(100, 12)
-        Me.subeme_chi_edu_mid_val_label4.TabIndex = 7
-        Me.subeme_chi_edu_mid_val_label4.Text = "中学校"
-        '
-        'subeme_chi_edu_ele_val_det_btn4
-        '
-        Me.subeme_chi_edu_ele_val_det_btn4.Location = New System.Drawing.Point(240, 18)
-        Me.subeme_chi_edu_ele_val_det_btn4.Name = "subeme_chi_edu_ele_val_det_btn4"
-        Me.subeme_chi_edu_ele_val_det_btn4.Size = New System.Drawing.Size(40, 21)
-        Me.subeme_chi_edu_ele_val_det_btn4.TabIndex = 8
-        Me.subeme_chi_edu_ele_val_det_btn4.Text = "詳細"
-        Me.subeme_chi_edu_ele_val_det_btn4.UseVisualStyleBackColor = True
-        '
-        'subeme_chi_edu_ele_val_label4
-        '
-        Me.subeme_chi_edu_ele_val_label4.AutoSize = True
-        Me.subeme_chi_edu_ele_val_label4.Location = New System.Drawing.Point(180, 3)
-        Me.subeme_chi_edu_ele_val_label4.Name = "subeme_chi_edu_ele_val_label4"
-        Me.subeme_chi_edu_ele_val_label4.Size = New System.Drawing.Size(100, 12)
-        Me.subeme_chi_edu_ele_val_label4.TabIndex = 9
-        Me.subeme_chi_edu_ele_val_label4.Text = "小学校"
-        '
-        'subeme_chi_edu_kind_val_det_btn4
-        '
-        Me.subeme_chi_edu_kind_val_det_btn4.Location = New System.Drawing.Point(130, 18)
-        Me.subeme_chi_edu_kind_val_det_btn4.Name = "subeme_chi_edu_kind_val_det_btn4"
-        Me.subeme_chi_edu_kind_val_det_btn4.Size = New System.Drawing.Size(40, 21)
-        Me.subeme_chi_edu_kind_val_det_btn4.TabIndex = 10
-        Me.subeme_chi_edu_kind_val_det_btn4.Text = "詳細"
-        Me.subeme_chi_edu_kind_val_det_btn4.UseVisualStyleBackColor = True
-        '
-        'subeme_chi_edu_kind_val_label4
-        '
-        Me.subeme_chi_edu_kind_val_label4.AutoSize = True
-        Me.subeme_chi_edu_kind_val_label4.Location = New System.Drawing.Point(70, 3)
-        Me.subeme_chi_edu_kind_val_label4.Name = "subeme_chi_edu_kind_val_label4"
-        Me.subeme_chi_edu_kind_val_label4.Size = New System.Drawing.Size(100, 12)
-        Me.subeme_chi_edu_kind_val_label4.TabIndex = 11
-        Me.subeme_chi_edu_kind_val_label4.Text = "幼稚園"
-        '
-        'subeme_chi_edu_school_val_label4
-        '
-        Me.subeme_chi_edu_school_val_label4.AutoSize = True
-        Me.subeme_chi_edu_school_val_label4.Location = New System.Drawing.Point(5, 24)
-        Me.subeme_chi_edu_school_val_label4.Name = "subeme_chi_edu_school_val_label4"
-        Me.subeme_chi_edu_school_val_label4.Size = New System.Drawing.Size(60, 12)
-        Me.subeme_chi_edu_school_val_label4.TabIndex = 12
-        Me.subeme_chi_edu_school_val_label4.Text = "教育費"
-        '
-        'subeme_chi_edu_all_val_label4
-        '
-        Me.subeme_chi_edu_all_val_label4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_4BindingSource, "all_val", True))
-        Me.subeme_chi_edu_all_val_label4.Location = New System.Drawing.Point(3, 17)
-        Me.subeme_chi_edu_all_val_label4.Name = "subeme_chi_edu_all_val_label4"
-        Me.subeme_chi_edu_all_val_label4.Size = New System.Drawing.Size(80, 12)
-        Me.subeme_chi_edu_all_val_label4.TabIndex = 13
-        '
-        'subeme_chi_edu_ele_school_val4
-        '
-        Me.subeme_chi_edu_ele_school_val4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_4BindingSource, "ele_school_val", True))
-        Me.subeme_chi_edu_ele_school_val4.Location = New System.Drawing.Point(180, 19)
-        Me.subeme_chi_edu_ele_school_val4.Name = "subeme_chi_edu_ele_school_val4"
-        Me.subeme_chi_edu_ele_school_val4.Size = New System.Drawing.Size(58, 19)
-        Me.subeme_chi_edu_ele_school_val4.TabIndex = 14
-        '
-        'subeme_chi_edu_mid_school_val4
-        '
-        Me.subeme_chi_edu_mid_school_val4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_4BindingSource, "mid_school_val", True))
-        Me.subeme_chi_edu_mid_school_val4.Location = New System.Drawing.Point(290, 19)
-        Me.subeme_chi_edu_mid_school_val4.Name = "subeme_chi_edu_mid_school_val4"
-        Me.subeme_chi_edu_mid_school_val4.Size = New System.Drawing.Size(58, 19)
-        Me.subeme_chi_edu_mid_school_val4.TabIndex = 15
-        '
-        'subeme_chi_edu_high_school_val4
-        '
-        Me.subeme_chi_edu_high_school_val4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_4BindingSource, "high_school_val", True))
-        Me.subeme_chi_edu_high_school_val4.Location = New System.Drawing.Point(400, 19)
-        Me.subeme_chi_edu_high_school_val4.Name = "subeme_chi_edu_high_school_val4"
-        Me.subeme_chi_edu_high_school_val4.Size = New System.Drawing.Size(58, 19)
-        Me.subeme_chi_edu_high_school_val4.TabIndex = 16
-        '
-        'subeme_chi_edu_college_school_val4
-        '
-        Me.subeme_chi_edu_college_school_val4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_4BindingSource, "univ_school_val", True))
-        Me.subeme_chi_edu_college_school_val4.Location = New System.Drawing.Point(510, 19)
-        Me.subeme_chi_edu_college_school_val4.Name = "subeme_chi_edu_college_school_val4"
-        Me.subeme_chi_edu_college_school_val4.Size = New System.Drawing.Size(58, 19)
-        Me.subeme_chi_edu_college_school_val4.TabIndex = 17
-        '
-        'subeme_chi_edu_school_test_val_btn4
-        '
-        Me.subeme_chi_edu_school_test_val_btn4.Location = New System.Drawing.Point(620, 17)
-        Me.subeme_chi_edu_school_test_val_btn4.Name = "subeme_chi_edu_school_test_val_btn4"
-        Me.subeme_chi_edu_school_test_val_btn4.Size = New System.Drawing.Size(100, 23)
-        Me.subeme_chi_edu_school_test_val_btn4.TabIndex = 18
-        Me.subeme_chi_edu_school_test_val_btn4.Text = "教育費参考資料"
-        Me.subeme_chi_edu_school_test_val_btn4.UseVisualStyleBackColor = True
-        '
-        'subeme_chi_edu_school_type_panel4
-        '
-        Me.subeme_chi_edu_school_type_panel4.Controls.Add(Me.subeme_chi_edu_area_mno4)
-        Me.subeme_chi_edu_school_type_panel4.Controls.Add(Me.subeme_chi_edu_area_label4)
-        Me.subeme_chi_edu_school_type_panel4.Controls.Add(Me.subeme_chi_edu_study_mno4)
-        Me.subeme_chi_edu_school_type_panel4.Controls.Add(Me.subeme_chi_edu_colleges_label4)
-        Me.subeme_chi_edu_school_type_panel4.Controls.Add(Me.subeme_chi_edu_college_mno4)
-        Me.subeme_chi_edu_school_type_panel4.Controls.Add(Me.subeme_chi_edu_high_school_mno4)
-        Me.subeme_chi_edu_school_type_panel4.Controls.Add(Me.subeme_chi_edu_mid_school_mno4)
-        Me.subeme_chi_edu_school_type_panel4.Controls.Add(Me.subeme_chi_edu_ele_school_mno4)
-        Me.subeme_chi_edu_school_type_panel4.Controls.Add(Me.subeme_chi_edu_kind_school_mno4)
-        Me.subeme_chi_edu_school_type_panel4.Controls.Add(Me.subeme_chi_edu_school_type_label4)
-        Me.subeme_chi_edu_school_type_panel4.Controls.Add(Me.subeme_chi_edu_college_label4)
-        Me.subeme_chi_edu_school_type_panel4.Controls.Add(Me.subeme_chi_edu_high_school_label4)
-        Me.subeme_chi_edu_school_type_panel4.Controls.Add(Me.subeme_chi_edu_mid_school_label4)
-        Me.subeme_chi_edu_school_type_panel4.Controls.Add(Me.subeme_chi_edu_ele_school_label4)
-        Me.subeme_chi_edu_school_type_panel4.Controls.Add(Me.subeme_chi_edu_kind_school_label4)
-        Me.subeme_chi_edu_school_type_panel4.Location = New System.Drawing.Point(3, 26)
-        Me.subeme_chi_edu_school_type_panel4.Name = "subeme_chi_edu_school_type_panel4"
-        Me.subeme_chi_edu_school_type_panel4.Size = New System.Drawing.Size(941, 46)
-        Me.subeme_chi_edu_school_type_panel4.TabIndex = 10
-        '
-        'subeme_chi_edu_area_mno4
-        '
-        Me.subeme_chi_edu_area_mno4.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl2_4BindingSource, "area_mno", True))
-        Me.subeme_chi_edu_area_mno4.DataSource = Me.Areamst32BindingSource
-        Me.subeme_chi_edu_area_mno4.DisplayMember = "area_name"
-        Me.subeme_chi_edu_area_mno4.FormattingEnabled = True
-        Me.subeme_chi_edu_area_mno4.Location = New System.Drawing.Point(730, 19)
-        Me.subeme_chi_edu_area_mno4.Name = "subeme_chi_edu_area_mno4"
-        Me.subeme_chi_edu_area_mno4.Size = New System.Drawing.Size(100, 20)
-        Me.subeme_chi_edu_area_mno4.TabIndex = 0
-        Me.subeme_chi_edu_area_mno4.ValueMember = "area_name"
-        '
-        'subeme_chi_edu_area_label4
-        '
-        Me.subeme_chi_edu_area_label4.AutoSize = True
-        Me.subeme_chi_edu_area_label4.Location = New System.Drawing.Point(730, 3)
-        Me.subeme_chi_edu_area_label4.Name = "subeme_chi_edu_area_label4"
-        Me.subeme_chi_edu_area_label4.Size = New System.Drawing.Size(100, 12)
-        Me.subeme_chi_edu_area_label4.TabIndex = 1
-        Me.subeme_chi_edu_area_label4.Text = "住まい"
-        '
-        'subeme_chi_edu_study_mno4
-        '
-        Me.subeme_chi_edu_study_mno4.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl2_4BindingSource, "study_mno", True))
-        Me.subeme_chi_edu_study_mno4.DataSource = Me.Studymst32BindingSource
-        Me.subeme_chi_edu_study_mno4.DisplayMember = "study_name"
-        Me.subeme_chi_edu_study_mno4.FormattingEnabled = True
-        Me.subeme_chi_edu_study_mno4.Location = New System.Drawing.Point(620, 19)
-        Me.subeme_chi_edu_study_mno4.Name = "subeme_chi_edu_study_mno4"
-        Me.subeme_chi_edu_study_mno4.Size = New System.Drawing.Size(100, 20)
-        Me.subeme_chi_edu_study_mno4.TabIndex = 2
-        Me.subeme_chi_edu_study_mno4.ValueMember = "study_name"
-        '
-        'subeme_chi_edu_colleges_label4
-        '
-        Me.subeme_chi_edu_colleges_label4.AutoSize = True
-        Me.subeme_chi_edu_colleges_label4.Location = New System.Drawing.Point(620, 3)
-        Me.subeme_chi_edu_colleges_label4.Name = "subeme_chi_edu_colleges_label4"
-        Me.subeme_chi_edu_colleges_label4.Size = New System.Drawing.Size(100, 12)
-        Me.subeme_chi_edu_colleges_label4.TabIndex = 3
-        Me.subeme_chi_edu_colleges_label4.Text = "学部"
-        '
-        'subeme_chi_edu_college_mno4
-        '
-        Me.subeme_chi_edu_college_mno4.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl2_4BindingSource, "collenge_mno", True))
-        Me.subeme_chi_edu_college_mno4.DataSource = Me.Collengemst32BindingSource
-        Me.subeme_chi_edu_college_mno4.DisplayMember = "collenge_name"
-        Me.subeme_chi_edu_college_mno4.FormattingEnabled = True
-        Me.subeme_chi_edu_college_mno4.Location = New System.Drawing.Point(510, 19)
-        Me.subeme_chi_edu_college_mno4.Name = "subeme_chi_edu_college_mno4"
-        Me.subeme_chi_edu_college_mno4.Size = New System.Drawing.Size(100, 20)
-        Me.subeme_chi_edu_college_mno4.TabIndex = 4
-        Me.subeme_chi_edu_college_mno4.ValueMember = "collenge_name"
-        '
-        'subeme_chi_edu_high_school_mno4
-        '
-        Me.subeme_chi_edu_high_school_mno4.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl2_4BindingSource, "high_school_mno", True))
-        Me.subeme_chi_edu_high_school_mno4.DataSource = Me.Schoolmstse3BindingSource
-        Me.subeme_chi_edu_high_school_mno4.DisplayMember = "school_name"
-        Me.subeme_chi_edu_high_school_mno4.FormattingEnabled = True
-        Me.subeme_chi_edu_high_school_mno4.Location = New System.Drawing.Point(400, 19)
-        Me.subeme_chi_edu_high_school_mno4.Name = "subeme_chi_edu_high_school_mno4"
-        Me.subeme_chi_edu_high_school_mno4.Size = New System.Drawing.Size(100, 20)
-        Me.subeme_chi_edu_high_school_mno4.TabIndex = 5
-        Me.subeme_chi_edu_high_school_mno4.ValueMember = "school_name"
-        '
-        'subeme_chi_edu_mid_school_mno4
-        '
-        Me.subeme_chi_edu_mid_school_mno4.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl2_4BindingSource, "mid_school_mno", True))
-        Me.subeme_chi_edu_mid_school_mno4.DataSource = Me.Schoolmstse31BindingSource
-        Me.subeme_chi_edu_mid_school_mno4.DisplayMember = "school_name"
-        Me.subeme_chi_edu_mid_school_mno4.FormattingEnabled = True
-        Me.subeme_chi_edu_mid_school_mno4.Location = New System.Drawing.Point(290, 19)
-        Me.subeme_chi_edu_mid_school_mno4.Name = "subeme_chi_edu_mid_school_mno4"
-        Me.subeme_chi_edu_mid_school_mno4.Size = New System.Drawing.Size(100, 20)
-        Me.subeme_chi_edu_mid_school_mno4.TabIndex = 6
-        Me.subeme_chi_edu_mid_school_mno4.ValueMember = "school_name"
-        '
-        'subeme_chi_edu_ele_school_mno4
-        '
-        Me.subeme_chi_edu_ele_school_mno4.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl2_4BindingSource, "ele_school_mno", True))
-        Me.subeme_chi_edu_ele_school_mno4.DataSource = Me.Schoolmstse32BindingSource
-        Me.subeme_chi_edu_ele_school_mno4.DisplayMember = "school_name"
-        Me.subeme_chi_edu_ele_school_mno4.FormattingEnabled = True
-        Me.subeme_chi_edu_ele_school_mno4.Location = New System.Drawing.Point(180, 19)
-        Me.subeme_chi_edu_ele_school_mno4.Name = "subeme_chi_edu_ele_school_mno4"
-        Me.subeme_chi_edu_ele_school_mno4.Size = New System.Drawing.Size(100, 20)
-        Me.subeme_chi_edu_ele_school_mno4.TabIndex = 7
-        Me.subeme_chi_edu_ele_school_mno4.ValueMember = "school_name"
-        '
-        'subeme_chi_edu_kind_school_mno4
-        '
-        Me.subeme_chi_edu_kind_school_mno4.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl2_4BindingSource, "kind_school_mno", True))
-        Me.subeme_chi_edu_kind_school_mno4.DataSource = Me.Schoolmstse33BindingSource
-        Me.subeme_chi_edu_kind_school_mno4.DisplayMember = "school_name"
-        Me.subeme_chi_edu_kind_school_mno4.FormattingEnabled = True
-        Me.subeme_chi_edu_kind_school_mno4.Location = New System.Drawing.Point(70, 19)
-        Me.subeme_chi_edu_kind_school_mno4.Name = "subeme_chi_edu_kind_school_mno4"
-        Me.subeme_chi_edu_kind_school_mno4.Size = New System.Drawing.Size(100, 20)
-        Me.subeme_chi_edu_kind_school_mno4.TabIndex = 8
-        Me.subeme_chi_edu_kind_school_mno4.ValueMember = "school_name"
-        '
-        'subeme_chi_edu_school_type_label4
-        '
-        Me.subeme_chi_edu_school_type_label4.AutoSize = True
-        Me.subeme_chi_edu_school_type_label4.Location = New System.Drawing.Point(5, 24)
-        Me.subeme_chi_edu_school_type_label4.Name = "subeme_chi_edu_school_type_label4"
-        Me.subeme_chi_edu_school_type_label4.Size = New System.Drawing.Size(60, 12)
-        Me.subeme_chi_edu_school_type_label4.TabIndex = 9
-        Me.subeme_chi_edu_school_type_label4.Text = "学校種別"
-        '
-        'subeme_chi_edu_college_label4
-        '
-        Me.subeme_chi_edu_college_label4.AutoSize = True
-        Me.subeme_chi_edu_college_label4.Location = New System.Drawing.Point(510, 3)
-        Me.subeme_chi_edu_college_label4.Name = "subeme_chi_edu_college_label4"
-        Me.subeme_chi_edu_college_label4.Size = New System.Drawing.Size(100, 12)
-        Me.subeme_chi_edu_college_label4.TabIndex = 10
-        Me.subeme_chi_edu_college_label4.Text = "大学"
-        '
-        'subeme_chi_edu_high_school_label4
-        '
-        Me.subeme_chi_edu_high_school_label4.AutoSize = True
-        Me.subeme_chi_edu_high_school_label4.Location = New System.Drawing.Point(400, 3)
-        Me.subeme_chi_edu_high_school_label4.Name = "subeme_chi_edu_high_school_label4"
-        Me.subeme_chi_edu_high_school_label4.Size = New System.Drawing.Size(100, 12)
-        Me.subeme_chi_edu_high_school_label4.TabIndex = 11
-        Me.subeme_chi_edu_high_school_label4.Text = "高校"
-        '
-        'subeme_chi_edu_mid_school_label4
-        '
-        Me.subeme_chi_edu_mid_school_label4.AutoSize = True
-        Me.subeme_chi_edu_mid_school_label4.Location = New System.Drawing.Point(290, 3)
-        Me.subeme_chi_edu_mid_school_label4.Name = "subeme_chi_edu_mid_school_label4"
-        Me.subeme_chi_edu_mid_school_label4.Size = New System.Drawing.Size(100, 12)
-        Me.subeme_chi_edu_mid_school_label4.TabIndex = 12
-        Me.subeme_chi_edu_mid_school_label4.Text = "中学校"
-        '
-        'subeme_chi_edu_ele_school_label4
-        '
-        Me.subeme_chi_edu_ele_school_label4.AutoSize = True
-        Me.subeme_chi_edu_ele_school_label4.Location = New System.Drawing.Point(180, 3)
-        Me.subeme_chi_edu_ele_school_label4.Name = "subeme_chi_edu_ele_school_label4"
-        Me.subeme_chi_edu_ele_school_label4.Size = New System.Drawing.Size(100, 12)
-        Me.subeme_chi_edu_ele_school_label4.TabIndex = 13
-        Me.subeme_chi_edu_ele_school_label4.Text = "小学校"
-        '
-        'subeme_chi_edu_kind_school_label4
-        '
-        Me.subeme_chi_edu_kind_school_label4.AutoSize = True
-        Me.subeme_chi_edu_kind_school_label4.Location = New System.Drawing.Point(70, 3)
-        Me.subeme_chi_edu_kind_school_label4.Name = "subeme_chi_edu_kind_school_label4"
-        Me.subeme_chi_edu_kind_school_label4.Size = New System.Drawing.Size(100, 12)
-        Me.subeme_chi_edu_kind_school_label4.TabIndex = 14
-        Me.subeme_chi_edu_kind_school_label4.Text = "幼稚園"
-        '
-        'subeme_chi_edu_all_val_panel4
-        '
-        Me.subeme_chi_edu_all_val_panel4.Controls.Add(Me.subeme_chi_edu_all_vals_label4)
-        Me.subeme_chi_edu_all_val_panel4.Controls.Add(Me.subeme_chi_edu_all_upval_label4)
-        Me.subeme_chi_edu_all_val_panel4.Location = New System.Drawing.Point(851, 74)
-        Me.subeme_chi_edu_all_val_panel4.Name = "subeme_chi_edu_all_val_panel4"
-        Me.subeme_chi_edu_all_val_panel4.Size = New System.Drawing.Size(91, 46)
-        Me.subeme_chi_edu_all_val_panel4.TabIndex = 11
-        '
-        'subeme_chi_edu_all_vals_label4
-        '
-        Me.subeme_chi_edu_all_vals_label4.AutoSize = True
-        Me.subeme_chi_edu_all_vals_label4.Location = New System.Drawing.Point(3, 3)
-        Me.subeme_chi_edu_all_vals_label4.Name = "subeme_chi_edu_all_vals_label4"
-        Me.subeme_chi_edu_all_vals_label4.Size = New System.Drawing.Size(60, 12)
-        Me.subeme_chi_edu_all_vals_label4.TabIndex = 0
-        Me.subeme_chi_edu_all_vals_label4.Text = "合計金額"
-        '
-        'subeme_chi_edu_all_upval_label4
-        '
-        Me.subeme_chi_edu_all_upval_label4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_4BindingSource, "upall_val", True))
-        Me.subeme_chi_edu_all_upval_label4.Location = New System.Drawing.Point(3, 30)
-        Me.subeme_chi_edu_all_upval_label4.Name = "subeme_chi_edu_all_upval_label4"
-        Me.subeme_chi_edu_all_upval_label4.Size = New System.Drawing.Size(80, 12)
-        Me.subeme_chi_edu_all_upval_label4.TabIndex = 1
-        '
-        'subeme_chi_edu3
-        '
-        Me.subeme_chi_edu3.Controls.Add(Me.subeme_chi_edu_grade_label3)
-        Me.subeme_chi_edu3.Controls.Add(Me.subeme_chi_edu_year_label3)
-        Me.subeme_chi_edu3.Controls.Add(Me.subeme_chi_edu_year_text3)
-        Me.subeme_chi_edu3.Controls.Add(Me.subeme_chi_edu_status_label3)
-        Me.subeme_chi_edu3.Controls.Add(Me.subeme_chi_edu_status_combo3)
-        Me.subeme_chi_edu3.Controls.Add(Me.subeme_chi_edu_fs_age_label3)
-        Me.subeme_chi_edu3.Controls.Add(Me.subeme_chi_edu_age_label3)
-        Me.subeme_chi_edu3.Controls.Add(Me.subeme_chi_edu_fsno_label3)
-        Me.subeme_chi_edu3.Controls.Add(Me.subeme_chi_edu_fsno_text3)
-        Me.subeme_chi_edu3.Controls.Add(Me.subeme_chi_edu_school_val_panel3)
-        Me.subeme_chi_edu3.Controls.Add(Me.subeme_chi_edu_school_type_panel3)
-        Me.subeme_chi_edu3.Controls.Add(Me.subeme_chi_edu_all_val_panel3)
-        Me.subeme_chi_edu3.Location = New System.Drawing.Point(6, 678)
-        Me.subeme_chi_edu3.Name = "subeme_chi_edu3"
-        Me.subeme_chi_edu3.Size = New System.Drawing.Size(951, 124)
-        Me.subeme_chi_edu3.TabIndex = 7
-        '
-        'subeme_chi_edu_grade_label3
-        '
-        Me.subeme_chi_edu_grade_label3.AutoSize = True
-        Me.subeme_chi_edu_grade_label3.Location = New System.Drawing.Point(413, 8)
-        Me.subeme_chi_edu_grade_label3.Name = "subeme_chi_edu_grade_label3"
-        Me.subeme_chi_edu_grade_label3.Size = New System.Drawing.Size(30, 12)
-        Me.subeme_chi_edu_grade_label3.TabIndex = 0
-        Me.subeme_chi_edu_grade_label3.Text = "年生"
-        '
-        'subeme_chi_edu_year_label3
-        '
-        Me.subeme_chi_edu_year_label3.AutoSize = True
-        Me.subeme_chi_edu_year_label3.Location = New System.Drawing.Point(351, 8)
-        Me.subeme_chi_edu_year_label3.Name = "subeme_chi_edu_year_label3"
-        Me.subeme_chi_edu_year_label3.Size = New System.Drawing.Size(30, 12)
-        Me.subeme_chi_edu_year_label3.TabIndex = 1
-        Me.subeme_chi_edu_year_label3.Text = "学年"
-        '
-        'subeme_chi_edu_year_text3
-        '
-        Me.subeme_chi_edu_year_text3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_3BindingSource, "sch_status_grade", True))
-        Me.subeme_chi_edu_year_text3.Location = New System.Drawing.Point(387, 8)
-        Me.subeme_chi_edu_year_text3.Name = "subeme_chi_edu_year_text3"
-        Me.subeme_chi_edu_year_text3.Size = New System.Drawing.Size(20, 12)
-        Me.subeme_chi_edu_year_text3.TabIndex = 2
-        '
-        'subeme_chi_edu_status_label3
-        '
-        Me.subeme_chi_edu_status_label3.AutoSize = True
-        Me.subeme_chi_edu_status_label3.Location = New System.Drawing.Point(229, 8)
-        Me.subeme_chi_edu_status_label3.Name = "subeme_chi_edu_status_label3"
-        Me.subeme_chi_edu_status_label3.Size = New System.Drawing.Size(50, 12)
-        Me.subeme_chi_edu_status_label3.TabIndex = 3
-        Me.subeme_chi_edu_status_label3.Text = "就学状況"
-        '
-        'subeme_chi_edu_status_combo3
-        '
-        Me.subeme_chi_edu_status_combo3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_3BindingSource, "sch_status_mno", True))
-        Me.subeme_chi_edu_status_combo3.Location = New System.Drawing.Point(285, 8)
-        Me.subeme_chi_edu_status_combo3.Name = "subeme_chi_edu_status_combo3"
-        Me.subeme_chi_edu_status_combo3.Size = New System.Drawing.Size(60, 12)
-        Me.subeme_chi_edu_status_combo3.TabIndex = 4
-        '
-        'subeme_chi_edu_fs_age_label3
-        '
-        Me.subeme_chi_edu_fs_age_label3.AutoSize = True
-        Me.subeme_chi_edu_fs_age_label3.Location = New System.Drawing.Point(183, 8)
-        Me.subeme_chi_edu_fs_age_label3.Name = "subeme_chi_edu_fs_age_label3"
-        Me.subeme_chi_edu_fs_age_label3.Size = New System.Drawing.Size(40, 12)
-        Me.subeme_chi_edu_fs_age_label3.TabIndex = 5
-        '
-        'subeme_chi_edu_age_label3
-        '
-        Me.subeme_chi_edu_age_label3.AutoSize = True
-        Me.subeme_chi_edu_age_label3.Location = New System.Drawing.Point(147, 8)
-        Me.subeme_chi_edu_age_label3.Name = "subeme_chi_edu_age_label3"
-        Me.subeme_chi_edu_age_label3.Size = New System.Drawing.Size(30, 12)
-        Me.subeme_chi_edu_age_label3.TabIndex = 6
-        Me.subeme_chi_edu_age_label3.Text = "年齢"
-        '
-        'subeme_chi_edu_fsno_label3
-        '
-        Me.subeme_chi_edu_fsno_label3.AutoSize = True
-        Me.subeme_chi_edu_fsno_label3.Location = New System.Drawing.Point(5, 8)
-        Me.subeme_chi_edu_fsno_label3.Name = "subeme_chi_edu_fsno_label3"
-        Me.subeme_chi_edu_fsno_label3.Size = New System.Drawing.Size(40, 12)
-        Me.subeme_chi_edu_fsno_label3.TabIndex = 7
-        Me.subeme_chi_edu_fsno_label3.Text = "お子様"
-        '
-        'subeme_chi_edu_fsno_text3
-        '
-        Me.subeme_chi_edu_fsno_text3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_3BindingSource, "child_edu_fs_no", True))
-        Me.subeme_chi_edu_fsno_text3.Location = New System.Drawing.Point(51, 8)
-        Me.subeme_chi_edu_fsno_text3.Name = "subeme_chi_edu_fsno_text3"
-        Me.subeme_chi_edu_fsno_text3.Size = New System.Drawing.Size(90, 12)
-        Me.subeme_chi_edu_fsno_text3.TabIndex = 8
-        '
-        'subeme_chi_edu_school_val_panel3
-        '
-        Me.subeme_chi_edu_school_val_panel3.Controls.Add(Me.subeme_chi_edu_kind_school_val3)
-        Me.subeme_chi_edu_school_val_panel3.Controls.Add(Me.subeme_chi_edu_colleges_val_label3)
-        Me.subeme_chi_edu_school_val_panel3.Controls.Add(Me.subeme_chi_edu_college_val_det_btn3)
-        Me.subeme_chi_edu_school_val_panel3.Controls.Add(Me.subeme_chi_edu_college_val_label3)
-        Me.subeme_chi_edu_school_val_panel3.Controls.Add(Me.subeme_chi_edu_high_val_det_btn3)
-        Me.subeme_chi_edu_school_val_panel3.Controls.Add(Me.subeme_chi_edu_high_val_label3)
-        Me.subeme_chi_edu_school_val_panel3.Controls.Add(Me.subeme_chi_edu_mid_val_det_btn3)
-        Me.subeme_chi_edu_school_val_panel3.Controls.Add(Me.subeme_chi_edu_mid_val_label3)
-        Me.subeme_chi_edu_school_val_panel3.Controls.Add(Me.subeme_chi_edu_ele_val_det_btn3)
-        Me.subeme_chi_edu_school_val_panel3.Controls.Add(Me.subeme_chi_edu_ele_val_label3)
-        Me.subeme_chi_edu_school_val_panel3.Controls.Add(Me.subeme_chi_edu_kind_val_det_btn3)
-        Me.subeme_chi_edu_school_val_panel3.Controls.Add(Me.subeme_chi_edu_kind_val_label3)
-        Me.subeme_chi_edu_school_val_panel3.Controls.Add(Me.subeme_chi_edu_school_val_label3)
-        Me.subeme_chi_edu_school_val_panel3.Controls.Add(Me.subeme_chi_edu_all_val_label3)
-        Me.subeme_chi_edu_school_val_panel3.Controls.Add(Me.subeme_chi_edu_ele_school_val3)
-        Me.subeme_chi_edu_school_val_panel3.Controls.Add(Me.subeme_chi_edu_mid_school_val3)
-        Me.subeme_chi_edu_school_val_panel3.Controls.Add(Me.subeme_chi_edu_high_school_val3)
-        Me.subeme_chi_edu_school_val_panel3.Controls.Add(Me.subeme_chi_edu_college_school_val3)
-        Me.subeme_chi_edu_school_val_panel3.Controls.Add(Me.subeme_chi_edu_school_test_val_btn3)
-        Me.subeme_chi_edu_school_val_panel3.Location = New System.Drawing.Point(3, 74)
-        Me.subeme_chi_edu_school_val_panel3.Name = "subeme_chi_edu_school_val_panel3"
-        Me.subeme_chi_edu_school_val_panel3.Size = New System.Drawing.Size(845, 46)
-        Me.subeme_chi_edu_school_val_panel3.TabIndex = 9
-        '
-        'subeme_chi_edu_kind_school_val3
-        '
-        Me.subeme_chi_edu_kind_school_val3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_3BindingSource, "kind_school_val", True))
-        Me.subeme_chi_edu_kind_school_val3.Location = New System.Drawing.Point(70, 19)
-        Me.subeme_chi_edu_kind_school_val3.Name = "subeme_chi_edu_kind_school_val3"
-        Me.subeme_chi_edu_kind_school_val3.Size = New System.Drawing.Size(58, 19)
-        Me.subeme_chi_edu_kind_school_val3.TabIndex = 0
-        '
-        'subeme_chi_edu_colleges_val_label3
-        '
-        Me.subeme_chi_edu_colleges_val_label3.AutoSize = True
-        Me.subeme_chi_edu_colleges_val_label3.Location = New System.Drawing.Point(620, 3)
-        Me.subeme_chi_edu_colleges_val_label3.Name = "subeme_chi_edu_colleges_val_label3"
-        Me.subeme_chi_edu_colleges_val_label3.Size = New System.Drawing.Size(100, 12)
-        Me.subeme_chi_edu_colleges_val_label3.TabIndex = 1
-        Me.subeme_chi_edu_colleges_val_label3.Text = "大学等"
-        '
-        'subeme_chi_edu_college_val_det_btn3
-        '
-        Me.subeme_chi_edu_college_val_det_btn3.Location = New System.Drawing.Point(570, 18)
-        Me.subeme_chi_edu_college_val_det_btn3.Name = "subeme_chi_edu_college_val_det_btn3"
-        Me.subeme_chi_edu_college_val_det_btn3.Size = New System.Drawing.Size(40, 21)
-        Me.subeme_chi_edu_college_val_det_btn3.TabIndex = 2
-        Me.subeme_chi_edu_college_val_det_btn3.Text = "詳細"
-        Me.subeme_chi_edu_college_val_det_btn3.UseVisualStyleBackColor = True
-        '
-        'subeme_chi_edu_college_val_label3
-        '
-        Me.subeme_chi_edu_college_val_label3.AutoSize = True
-        Me.subeme_chi_edu_college_val_label3.Location = New System.Drawing.Point(510, 3)
-        Me.subeme_chi_edu_college_val_label3.Name = "subeme_chi_edu_college_val_label3"
-        Me.subeme_chi_edu_college_val_label3.Size = New System.Drawing.Size(100, 12)
-        Me.subeme_chi_edu_college_val_label3.TabIndex = 3
-        Me.subeme_chi_edu_college_val_label3.Text = "大学"
-        '
-        'subeme_chi_edu_high_val_det_btn3
-        '
-        Me.subeme_chi_edu_high_val_det_btn3.Location = New System.Drawing.Point(460, 18)
-        Me.subeme_chi_edu_high_val_det_btn3.Name = "subeme_chi_edu_high_val_det_btn3"
-        Me.subeme_chi_edu_high_val_det_btn3.Size = New System.Drawing.Size(40, 21)
-        Me.subeme_chi_edu_high_val_det_btn3.TabIndex = 4
-        Me.subeme_chi_edu_high_val_det_btn3.Text = "詳細"
-        Me.subeme_chi_edu_high_val_det_btn3.UseVisualStyleBackColor = True
-        '
-        'subeme_chi_edu_high_val_label3
-        '
-        Me.subeme_chi_edu_high_val_label3.AutoSize = True
-        Me.subeme_chi_edu_high_val_label3.Location = New System.Drawing.Point(400, 3)
-        Me.subeme_chi_edu_high_val_label3.Name = "subeme_chi_edu_high_val_label3"
-        Me.subeme_chi_edu_high_val_label3.Size = New System.Drawing.Size(100, 12)
-        Me.subeme_chi_edu_high_val_label3.TabIndex = 5
-        Me.subeme_chi_edu_high_val_label3.Text = "高校"
-        '
-        'subeme_chi_edu_mid_val_det_btn3
-        '
-        Me.subeme_chi_edu_mid_val_det_btn3.Location = New System.Drawing.Point(350, 18)
-        Me.subeme_chi_edu_mid_val_det_btn3.Name = "subeme_chi_edu_mid_val_det_btn3"
-        Me.subeme_chi_edu_mid_val_det_btn3.Size = New System.Drawing.Size(40, 21)
-        Me.subeme_chi_edu_mid_val_det_btn3.TabIndex = 6
-        Me.subeme_chi_edu_mid_val_det_btn3.Text = "詳細"
-        Me.subeme_chi_edu_mid_val_det_btn3.UseVisualStyleBackColor = True
-        '
-        'subeme_chi_edu_mid_val_label3
-        '
-        Me.subeme_chi_edu_mid_val_label3.AutoSize = True
-        Me.subeme_chi_edu_mid_val_label3.Location = New System.Drawing.Point(290, 3)
-        Me.subeme_chi_edu_mid_val_label3.Name = "subeme_chi_edu_mid_val_label3"
-        Me.subeme_chi_edu_mid_val_label3.Size = New System.Drawing.Size(100, 12)
-        Me.subeme_chi_edu_mid_val_label3.TabIndex = 7
-        Me.subeme_chi_edu_mid_val_label3.Text = "中学校"
-        '
-        'subeme_chi_edu_ele_val_det_btn3
-        '
-        Me.subeme_chi_edu_ele_val_det_btn3.Location = New System.Drawing.Point(240, 18)
-        Me.subeme_chi_edu_ele_val_det_btn3.Name = "subeme_chi_edu_ele_val_det_btn3"
-        Me.subeme_chi_edu_ele_val_det_btn3.Size = New System.Drawing.Size(40, 21)
-        Me.subeme_chi_edu_ele_val_det_btn3.TabIndex = 8
-        Me.subeme_chi_edu_ele_val_det_btn3.Text = "詳細"
-        Me.subeme_chi_edu_ele_val_det_btn3.UseVisualStyleBackColor = True
-        '
-        'subeme_chi_edu_ele_val_label3
-        '
-        Me.subeme_chi_edu_ele_val_label3.AutoSize = True
-        Me.subeme_chi_edu_ele_val_label3.Location = New System.Drawing.Point(180, 3)
-        Me.subeme_chi_edu_ele_val_label3.Name = "subeme_chi_edu_ele_val_label3"
-        Me.subeme_chi_edu_ele_val_label3.Size = New System.Drawing.Size(100, 12)
-        Me.subeme_chi_edu_ele_val_label3.TabIndex = 9
-        Me.subeme_chi_edu_ele_val_label3.Text = "小学校"
-        '
-        'subeme_chi_edu_kind_val_det_btn3
-        '
-        Me.subeme_chi_edu_kind_val_det_btn3.Location = New System.Drawing.Point(130, 18)
-        Me.subeme_chi_edu_kind_val_det_btn3.Name = "subeme_chi_edu_kind_val_det_btn3"
-        Me.subeme_chi_edu_kind_val_det_btn3.Size = New System.Drawing.Size(40, 21)
-        Me.subeme_chi_edu_kind_val_det_btn3.TabIndex = 10
-        Me.subeme_chi_edu_kind_val_det_btn3.Text = "詳細"
-        Me.subeme_chi_edu_kind_val_det_btn3.UseVisualStyleBackColor = True
-        '
-        'subeme_chi_edu_kind_val_label3
-        '
-        Me.subeme_chi_edu_kind_val_label3.AutoSize = True
-        Me.subeme_chi_edu_kind_val_label3.Location = New System.Drawing.Point(70, 3)
-        Me.subeme_chi_edu_kind_val_label3.Name = "subeme_chi_edu_kind_val_label3"
-        Me.subeme_chi_edu_kind_val_label3.Size = New System.Drawing.Size(100, 12)
-        Me.subeme_chi_edu_kind_val_label3.TabIndex = 11
-        Me.subeme_chi_edu_kind_val_label3.Text = "幼稚園"
-        '
-        'subeme_chi_edu_school_val_label3
-        '
-        Me.subeme_chi_edu_school_val_label3.AutoSize = True
-        Me.subeme_chi_edu_school_val_label3.Location = New System.Drawing.Point(5, 24)
-        Me.subeme_chi_edu_school_val_label3.Name = "subeme_chi_edu_school_val_label3"
-        Me.subeme_chi_edu_school_val_label3.Size = New System.Drawing.Size(60, 12)
-        Me.subeme_chi_edu_school_val_label3.TabIndex = 12
-        Me.subeme_chi_edu_school_val_label3.Text = "教育費"
-        '
-        'subeme_chi_edu_all_val_label3
-        '
-        Me.subeme_chi_edu_all_val_label3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_3BindingSource, "all_val", True))
-        Me.subeme_chi_edu_all_val_label3.Location = New System.Drawing.Point(3, 17)
-        Me.subeme_chi_edu_all_val_label3.Name = "subeme_chi_edu_all_val_label3"
-        Me.subeme_chi_edu_all_val_label3.Size = New System.Drawing.Size(80, 12)
-        Me.subeme_chi_edu_all_val_label3.TabIndex = 13
-        '
-        'subeme_chi_edu_ele_school_val3
-        '
-        Me.subeme_chi_edu_ele_school_val3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_3BindingSource, "ele_school_val", True))
-        Me.subeme_chi_edu_ele_school_val3.Location = New System.Drawing.Point(180, 19)
-        Me.subeme_chi_edu_ele_school_val3.Name = "subeme_chi_edu_ele_school_val3"
-        Me.subeme_chi_edu_ele_school_val3.Size = New System.Drawing.Size(58, 19)
-        Me.subeme_chi_edu_ele_school_val3.TabIndex = 14
-        '
-        'subeme_chi_edu_mid_school_val3
-        '
-        Me.subeme_chi_edu_mid_school_val3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_3BindingSource, "mid_school_val", True))
-        Me.subeme_chi_edu_mid_school_val3.Location = New System.Drawing.Point(290, 19)
-        Me.subeme_chi_edu_mid_school_val3.Name = "subeme_chi_edu_mid_school_val3"
-        Me.subeme_chi_edu_mid_school_val3.Size = New System.Drawing.Size(58, 19)
-        Me.subeme_chi_edu_mid_school_val3.TabIndex = 15
-        '
-        'subeme_chi_edu_high_school_val3
-        '
-        Me.subeme_chi_edu_high_school_val3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_3BindingSource, "high_school_val", True))
-        Me.subeme_chi_edu_high_school_val3.Location = New System.Drawing.Point(400, 19)
-        Me.subeme_chi_edu_high_school_val3.Name = "subeme_chi_edu_high_school_val3"
-        Me.subeme_chi_edu_high_school_val3.Size = New System.Drawing.Size(58, 19)
-        Me.subeme_chi_edu_high_school_val3.TabIndex = 16
-        '
-        'subeme_chi_edu_college_school_val3
-        '
-        Me.subeme_chi_edu_college_school_val3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_3BindingSource, "univ_school_val", True))
-        Me.subeme_chi_edu_college_school_val3.Location = New System.Drawing.Point(510, 19)
-        Me.subeme_chi_edu_college_school_val3.Name = "subeme_chi_edu_college_school_val3"
-        Me.subeme_chi_edu_college_school_val3.Size = New System.Drawing.Size(58, 19)
-        Me.subeme_chi_edu_college_school_val3.TabIndex = 17
-        '
-        'subeme_chi_edu_school_test_val_btn3
-        '
-        Me.subeme_chi_edu_school_test_val_btn3.Location = New System.Drawing.Point(620, 17)
-        Me.subeme_chi_edu_school_test_val_btn3.Name = "subeme_chi_edu_school_test_val_btn3"
-        Me.subeme_chi_edu_school_test_val_btn3.Size = New System.Drawing.Size(100, 23)
-        Me.subeme_chi_edu_school_test_val_btn3.TabIndex = 18
-        Me.subeme_chi_edu_school_test_val_btn3.Text = "教育費参考資料"
-        Me.subeme_chi_edu_school_test_val_btn3.UseVisualStyleBackColor = True
-        '
-        'subeme_chi_edu_school_type_panel3
-        '
-        Me.subeme_chi_edu_school_type_panel3.Controls.Add(Me.subeme_chi_edu_area_mno3)
-        Me.subeme_chi_edu_school_type_panel3.Controls.Add(Me.subeme_chi_edu_area_label3)
-        Me.subeme_chi_edu_school_type_panel3.Controls.Add(Me.subeme_chi_edu_study_mno3)
-        Me.subeme_chi_edu_school_type_panel3.Controls.Add(Me.subeme_chi_edu_colleges_label3)
-        Me.subeme_chi_edu_school_type_panel3.Controls.Add(Me.subeme_chi_edu_college_mno3)
-        Me.subeme_chi_edu_school_type_panel3.Controls.Add(Me.subeme_chi_edu_high_school_mno3)
-        Me.subeme_chi_edu_school_type_panel3.Controls.Add(Me.subeme_chi_edu_mid_school_mno3)
-        Me.subeme_chi_edu_school_type_panel3.Controls.Add(Me.subeme_chi_edu_ele_school_mno3)
-        Me.subeme_chi_edu_school_type_panel3.Controls.Add(Me.subeme_chi_edu_kind_school_mno3)
-        Me.subeme_chi_edu_school_type_panel3.Controls.Add(Me.subeme_chi_edu_school_type_label3)
-        Me.subeme_chi_edu_school_type_panel3.Controls.Add(Me.subeme_chi_edu_college_label3)
-        Me.subeme_chi_edu_school_type_panel3.Controls.Add(Me.subeme_chi_edu_high_school_label3)
-        Me.subeme_chi_edu_school_type_panel3.Controls.Add(Me.subeme_chi_edu_mid_school_label3)
-        Me.subeme_chi_edu_school_type_panel3.Controls.Add(Me.subeme_chi_edu_ele_school_label3)
-        Me.subeme_chi_edu_school_type_panel3.Controls.Add(Me.subeme_chi_edu_kind_school_label3)
-        Me.subeme_chi_edu_school_type_panel3.Location = New System.Drawing.Point(3, 26)
-        Me.subeme_chi_edu_school_type_panel3.Name = "subeme_chi_edu_school_type_panel3"
-        Me.subeme_chi_edu_school_type_panel3.Size = New System.Drawing.Size(941, 46)
-        Me.subeme_chi_edu_school_type_panel3.TabIndex = 10
-        '
-        'subeme_chi_edu_area_mno3
-        '
-        Me.subeme_chi_edu_area_mno3.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl2_3BindingSource, "area_mno", True))
-        Me.subeme_chi_edu_area_mno3.DataSource = Me.Areamst22BindingSource
-        Me.subeme_chi_edu_area_mno3.DisplayMember = "area_name"
-        Me.subeme_chi_edu_area_mno3.FormattingEnabled = True
-        Me.subeme_chi_edu_area_mno3.Location = New System.Drawing.Point(730, 19)
-        Me.subeme_chi_edu_area_mno3.Name = "subeme_chi_edu_area_mno3"
-        Me.subeme_chi_edu_area_mno3.Size = New System.Drawing.Size(100, 20)
-        Me.subeme_chi_edu_area_mno3.TabIndex = 0
-        Me.subeme_chi_edu_area_mno3.ValueMember = "area_name"
-        '
-        'subeme_chi_edu_area_label3
-        '
-        Me.subeme_chi_edu_area_label3.AutoSize = True
-        Me.subeme_chi_edu_area_label3.Location = New System.Drawing.Point(730, 3)
-        Me.subeme_chi_edu_area_label3.Name = "subeme_chi_edu_area_label3"
-        Me.subeme_chi_edu_area_label3.Size = New System.Drawing.Size(100, 12)
-        Me.subeme_chi_edu_area_label3.TabIndex = 1
-        Me.subeme_chi_edu_area_label3.Text = "住まい"
-        '
-        'subeme_chi_edu_study_mno3
-        '
-        Me.subeme_chi_edu_study_mno3.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl2_3BindingSource, "study_mno", True))
-        Me.subeme_chi_edu_study_mno3.DataSource = Me.Studymst22BindingSource
-        Me.subeme_chi_edu_study_mno3.DisplayMember = "study_name"
-        Me.subeme_chi_edu_study_mno3.FormattingEnabled = True
-        Me.subeme_chi_edu_study_mno3.Location = New System.Drawing.Point(620, 19)
-        Me.subeme_chi_edu_study_mno3.Name = "subeme_chi_edu_study_mno3"
-        Me.subeme_chi_edu_study_mno3.Size = New System.Drawing.Size(100, 20)
-        Me.subeme_chi_edu_study_mno3.TabIndex = 2
-        Me.subeme_chi_edu_study_mno3.ValueMember = "study_name"
-        '
-        'subeme_chi_edu_colleges_label3
-        '
-        Me.subeme_chi_edu_colleges_label3.AutoSize = True
-        Me.subeme_chi_edu_colleges_label3.Location = New System.Drawing.Point(620, 3)
-        Me.subeme_chi_edu_colleges_label3.Name = "subeme_chi_edu_colleges_label3"
-        Me.subeme_chi_edu_colleges_label3.Size = New System.Drawing.Size(100, 12)
-        Me.subeme_chi_edu_colleges_label3.TabIndex = 3
-        Me.subeme_chi_edu_colleges_label3.Text = "学部"
-        '
-        'subeme_chi_edu_college_mno3
-        '
-        Me.subeme_chi_edu_college_mno3.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl2_3BindingSource, "collenge_mno", True))
-        Me.subeme_chi_edu_college_mno3.DataSource = Me.Collengemst22BindingSource
-        Me.subeme_chi_edu_college_mno3.DisplayMember = "collenge_name"
-        Me.subeme_chi_edu_college_mno3.FormattingEnabled = True
-        Me.subeme_chi_edu_college_mno3.Location = New System.Drawing.Point(510, 19)
-        Me.subeme_chi_edu_college_mno3.Name = "subeme_chi_edu_college_mno3"
-        Me.subeme_chi_edu_college_mno3.Size = New System.Drawing.Size(100, 20)
-        Me.subeme_chi_edu_college_mno3.TabIndex = 4
-        Me.subeme_chi_edu_college_mno3.ValueMember = "collenge_name"
-        '
-        'subeme_chi_edu_high_school_mno3
-        '
-        Me.subeme_chi_edu_high_school_mno3.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl2_3BindingSource, "high_school_mno", True))
-        Me.subeme_chi_edu_high_school_mno3.DataSource = Me.Schoolmstse2BindingSource
-        Me.subeme_chi_edu_high_school_mno3.DisplayMember = "school_name"
-        Me.subeme_chi_edu_high_school_mno3.FormattingEnabled = True
-        Me.subeme_chi_edu_high_school_mno3.Location = New System.Drawing.Point(400, 19)
-        Me.subeme_chi_edu_high_school_mno3.Name = "subeme_chi_edu_high_school_mno3"
-        Me.subeme_chi_edu_high_school_mno3.Size = New System.Drawing.Size(100, 20)
-        Me.subeme_chi_edu_high_school_mno3.TabIndex = 5
-        Me.subeme_chi_edu_high_school_mno3.ValueMember = "school_name"
-        '
-        'subeme_chi_edu_mid_school_mno3
-        '
-        Me.subeme_chi_edu_mid_school_mno3.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl2_3BindingSource, "mid_school_mno", True))
-        Me.subeme_chi_edu_mid_school_mno3.DataSource = Me.Schoolmstse21BindingSource
-        Me.subeme_chi_edu_mid_school_mno3.DisplayMember = "school_name"
-        Me.subeme_chi_edu_mid_school_mno3.FormattingEnabled = True
-        Me.subeme_chi_edu_mid_school_mno3.Location = New System.Drawing.Point(290, 19)
-        Me.subeme_chi_edu_mid_school_mno3.Name = "subeme_chi_edu_mid_school_mno3"
-        Me.subeme_chi_edu_mid_school_mno3.Size = New System.Drawing.Size(100, 20)
-        Me.subeme_chi_edu_mid_school_mno3.TabIndex = 6
-        Me.subeme_chi_edu_mid_school_mno3.ValueMember = "school_name"
-        '
-        'subeme_chi_edu_ele_school_mno3
-        '
-        Me.subeme_chi_edu_ele_school_mno3.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl2_3BindingSource, "ele_school_mno", True))
-        Me.subeme_chi_edu_ele_school_mno3.DataSource = Me.Schoolmstse22BindingSource
-        Me.subeme_chi_edu_ele_school_mno3.DisplayMember = "school_name"
-        Me.subeme_chi_edu_ele_school_mno3.FormattingEnabled = True
-        Me.subeme_chi_edu_ele_school_mno3.Location = New System.Drawing.Point(180, 19)
-        Me.subeme_chi_edu_ele_school_mno3.Name = "subeme_chi_edu_ele_school_mno3"
-        Me.subeme_chi_edu_ele_school_mno3.Size = New System.Drawing.Size(100, 20)
-        Me.subeme_chi_edu_ele_school_mno3.TabIndex = 7
-        Me.subeme_chi_edu_ele_school_mno3.ValueMember = "school_name"
-        '
-        'subeme_chi_edu_kind_school_mno3
-        '
-        Me.subeme_chi_edu_kind_school_mno3.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl2_3BindingSource, "kind_school_mno", True))
-        Me.subeme_chi_edu_kind_school_mno3.DataSource = Me.Schoolmstse23BindingSource
-        Me.subeme_chi_edu_kind_school_mno3.DisplayMember = "school_name"
-        Me.subeme_chi_edu_kind_school_mno3.FormattingEnabled = True
-        Me.subeme_chi_edu_kind_school_mno3.Location = New System.Drawing.Point(70, 19)
-        Me.subeme_chi_edu_kind_school_mno3.Name = "subeme_chi_edu_kind_school_mno3"
-        Me.subeme_chi_edu_kind_school_mno3.Size = New System.Drawing.Size(100, 20)
-        Me.subeme_chi_edu_kind_school_mno3.TabIndex = 8
-        Me.subeme_chi_edu_kind_school_mno3.ValueMember = "school_name"
-        '
-        'subeme_chi_edu_school_type_label3
-        '
-        Me.subeme_chi_edu_school_type_label3.AutoSize = True
-        Me.subeme_chi_edu_school_type_label3.Location = New System.Drawing.Point(5, 24)
-        Me.subeme_chi_edu_school_type_label3.Name = "subeme_chi_edu_school_type_label3"
-        Me.subeme_chi_edu_school_type_label3.Size = New System.Drawing.Size(60, 12)
-        Me.subeme_chi_edu_school_type_label3.TabIndex = 9
-        Me.subeme_chi_edu_school_type_label3.Text = "学校種別"
-        '
-        'subeme_chi_edu_college_label3
-        '
-        Me.subeme_chi_edu_college_label3.AutoSize = True
-        Me.subeme_chi_edu_college_label3.Location = New System.Drawing.Point(510, 3)
-        Me.subeme_chi_edu_college_label3.Name = "subeme_chi_edu_college_label3"
-        Me.subeme_chi_edu_college_label3.Size = New System.Drawing.Size(100, 12)
-        Me.subeme_chi_edu_college_label3.TabIndex = 10
-        Me.subeme_chi_edu_college_label3.Text = "大学"
-        '
-        'subeme_chi_edu_high_school_label3
-        '
-        Me.subeme_chi_edu_high_school_label3.AutoSize = True
-        Me.subeme_chi_edu_high_school_label3.Location = New System.Drawing.Point(400, 3)
-        Me.subeme_chi_edu_high_school_label3.Name = "subeme_chi_edu_high_school_label3"
-        Me.subeme_chi_edu_high_school_label3.Size = New System.Drawing.Size(100, 12)
-        Me.subeme_chi_edu_high_school_label3.TabIndex = 11
-        Me.subeme_chi_edu_high_school_label3.Text = "高校"
-        '
-        'subeme_chi_edu_mid_school_label3
-        '
-        Me.subeme_chi_edu_mid_school_label3.AutoSize = True
-        Me.subeme_chi_edu_mid_school_label3.Location = New System.Drawing.Point(290, 3)
-        Me.subeme_chi_edu_mid_school_label3.Name = "subeme_chi_edu_mid_school_label3"
-        Me.subeme_chi_edu_mid_school_label3.Size = New System.Drawing.Size(100, 12)
-        Me.subeme_chi_edu_mid_school_label3.TabIndex = 12
-        Me.subeme_chi_edu_mid_school_label3.Text = "中学校"
-        '
-        'subeme_chi_edu_ele_school_label3
-        '
-        Me.subeme_chi_edu_ele_school_label3.AutoSize = True
-        Me.subeme_chi_edu_ele_school_label3.Location = New System.Drawing.Point(180, 3)
-        Me.subeme_chi_edu_ele_school_label3.Name = "subeme_chi_edu_ele_school_label3"
-        Me.subeme_chi_edu_ele_school_label3.Size = New System.Drawing.Size(100, 12)
-        Me.subeme_chi_edu_ele_school_label3.TabIndex = 13
-        Me.subeme_chi_edu_ele_school_label3.Text = "小学校"
-        '
-        'subeme_chi_edu_kind_school_label3
-        '
-        Me.subeme_chi_edu_kind_school_label3.AutoSize = True
-        Me.subeme_chi_edu_kind_school_label3.Location = New System.Drawing.Point(70, 3)
-        Me.subeme_chi_edu_kind_school_label3.Name = "subeme_chi_edu_kind_school_label3"
-        Me.subeme_chi_edu_kind_school_label3.Size = New System.Drawing.Size(100, 12)
-        Me.subeme_chi_edu_kind_school_label3.TabIndex = 14
-        Me.subeme_chi_edu_kind_school_label3.Text = "幼稚園"
-        '
-        'subeme_chi_edu_all_val_panel3
-        '
-        Me.subeme_chi_edu_all_val_panel3.Controls.Add(Me.subeme_chi_edu_all_vals_label3)
-        Me.subeme_chi_edu_all_val_panel3.Controls.Add(Me.subeme_chi_edu_all_upval_label3)
-        Me.subeme_chi_edu_all_val_panel3.Location = New System.Drawing.Point(851, 74)
-        Me.subeme_chi_edu_all_val_panel3.Name = "subeme_chi_edu_all_val_panel3"
-        Me.subeme_chi_edu_all_val_panel3.Size = New System.Drawing.Size(91, 46)
-        Me.subeme_chi_edu_all_val_panel3.TabIndex = 11
-        '
-        'subeme_chi_edu_all_vals_label3
-        '
-        Me.subeme_chi_edu_all_vals_label3.AutoSize = True
-        Me.subeme_chi_edu_all_vals_label3.Location = New System.Drawing.Point(3, 3)
-        Me.subeme_chi_edu_all_vals_label3.Name = "subeme_chi_edu_all_vals_label3"
-        Me.subeme_chi_edu_all_vals_label3.Size = New System.Drawing.Size(60, 12)
-        Me.subeme_chi_edu_all_vals_label3.TabIndex = 0
-        Me.subeme_chi_edu_all_vals_label3.Text = "合計金額"
-        '
-        'subeme_chi_edu_all_upval_label3
-        '
-        Me.subeme_chi_edu_all_upval_label3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_3BindingSource, "upall_val", True))
-        Me.subeme_chi_edu_all_upval_label3.Location = New System.Drawing.Point(3, 30)
-        Me.subeme_chi_edu_all_upval_label3.Name = "subeme_chi_edu_all_upval_label3"
-        Me.subeme_chi_edu_all_upval_label3.Size = New System.Drawing.Size(80, 12)
-        Me.subeme_chi_edu_all_upval_label3.TabIndex = 1
+        'subeme_chi_edu1
+        '
+        Me.subeme_chi_edu1.Controls.Add(Me.subeme_chi_edu_grade_label1)
+        Me.subeme_chi_edu1.Controls.Add(Me.subeme_chi_edu_year_label1)
+        Me.subeme_chi_edu1.Controls.Add(Me.subeme_chi_edu_year_text1)
+        Me.subeme_chi_edu1.Controls.Add(Me.subeme_chi_edu_status_label1)
+        Me.subeme_chi_edu1.Controls.Add(Me.subeme_chi_edu_status_combo1)
+        Me.subeme_chi_edu1.Controls.Add(Me.subeme_chi_edu_fs_age_label1)
+        Me.subeme_chi_edu1.Controls.Add(Me.subeme_chi_edu_age_label1)
+        Me.subeme_chi_edu1.Controls.Add(Me.subeme_chi_edu_fsno_label1)
+        Me.subeme_chi_edu1.Controls.Add(Me.subeme_chi_edu_fsno_text1)
+        Me.subeme_chi_edu1.Controls.Add(Me.subeme_chi_edu_school_val_panel1)
+        Me.subeme_chi_edu1.Controls.Add(Me.subeme_chi_edu_school_type_panel1)
+        Me.subeme_chi_edu1.Controls.Add(Me.subeme_chi_edu_all_val_panel1)
+        Me.subeme_chi_edu1.Dock = System.Windows.Forms.DockStyle.Top
+        Me.subeme_chi_edu1.Location = New System.Drawing.Point(6, 38)
+        Me.subeme_chi_edu1.Name = "subeme_chi_edu1"
+        Me.subeme_chi_edu1.Size = New System.Drawing.Size(951, 124)
+        Me.subeme_chi_edu1.TabIndex = 2
+        '
+        'subeme_chi_edu_grade_label1
+        '
+        Me.subeme_chi_edu_grade_label1.AutoSize = True
+        Me.subeme_chi_edu_grade_label1.Location = New System.Drawing.Point(413, 8)
+        Me.subeme_chi_edu_grade_label1.Name = "subeme_chi_edu_grade_label1"
+        Me.subeme_chi_edu_grade_label1.Size = New System.Drawing.Size(30, 12)
+        Me.subeme_chi_edu_grade_label1.TabIndex = 0
+        Me.subeme_chi_edu_grade_label1.Text = "年生"
+        '
+        'subeme_chi_edu_year_label1
+        '
+        Me.subeme_chi_edu_year_label1.AutoSize = True
+        Me.subeme_chi_edu_year_label1.Location = New System.Drawing.Point(351, 8)
+        Me.subeme_chi_edu_year_label1.Name = "subeme_chi_edu_year_label1"
+        Me.subeme_chi_edu_year_label1.Size = New System.Drawing.Size(30, 12)
+        Me.subeme_chi_edu_year_label1.TabIndex = 1
+        Me.subeme_chi_edu_year_label1.Text = "学年"
+        '
+        'subeme_chi_edu_year_text1
+        '
+        Me.subeme_chi_edu_year_text1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_1BindingSource, "sch_status_grade", True))
+        Me.subeme_chi_edu_year_text1.Location = New System.Drawing.Point(387, 8)
+        Me.subeme_chi_edu_year_text1.Name = "subeme_chi_edu_year_text1"
+        Me.subeme_chi_edu_year_text1.Size = New System.Drawing.Size(20, 12)
+        Me.subeme_chi_edu_year_text1.TabIndex = 2
+        '
+        'subeme_chi_edu_status_label1
+        '
+        Me.subeme_chi_edu_status_label1.AutoSize = True
+        Me.subeme_chi_edu_status_label1.Location = New System.Drawing.Point(229, 8)
+        Me.subeme_chi_edu_status_label1.Name = "subeme_chi_edu_status_label1"
+        Me.subeme_chi_edu_status_label1.Size = New System.Drawing.Size(50, 12)
+        Me.subeme_chi_edu_status_label1.TabIndex = 3
+        Me.subeme_chi_edu_status_label1.Text = "就学状況"
+        '
+        'subeme_chi_edu_status_combo1
+        '
+        Me.subeme_chi_edu_status_combo1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_1BindingSource, "sch_status_mno", True))
+        Me.subeme_chi_edu_status_combo1.Location = New System.Drawing.Point(285, 8)
+        Me.subeme_chi_edu_status_combo1.Name = "subeme_chi_edu_status_combo1"
+        Me.subeme_chi_edu_status_combo1.Size = New System.Drawing.Size(60, 12)
+        Me.subeme_chi_edu_status_combo1.TabIndex = 4
+        '
+        'subeme_chi_edu_fs_age_label1
+        '
+        Me.subeme_chi_edu_fs_age_label1.AutoSize = True
+        Me.subeme_chi_edu_fs_age_label1.Location = New System.Drawing.Point(183, 8)
+        Me.subeme_chi_edu_fs_age_label1.Name = "subeme_chi_edu_fs_age_label1"
+        Me.subeme_chi_edu_fs_age_label1.Size = New System.Drawing.Size(40, 12)
+        Me.subeme_chi_edu_fs_age_label1.TabIndex = 5
+        '
+        'subeme_chi_edu_age_label1
+        '
+        Me.subeme_chi_edu_age_label1.AutoSize = True
+        Me.subeme_chi_edu_age_label1.Location = New System.Drawing.Point(147, 8)
+        Me.subeme_chi_edu_age_label1.Name = "subeme_chi_edu_age_label1"
+        Me.subeme_chi_edu_age_label1.Size = New System.Drawing.Size(30, 12)
+        Me.subeme_chi_edu_age_label1.TabIndex = 6
+        Me.subeme_chi_edu_age_label1.Text = "年齢"
+        '
+        'subeme_chi_edu_fsno_label1
+        '
+        Me.subeme_chi_edu_fsno_label1.AutoSize = True
+        Me.subeme_chi_edu_fsno_label1.Location = New System.Drawing.Point(5, 8)
+        Me.subeme_chi_edu_fsno_label1.Name = "subeme_chi_edu_fsno_label1"
+        Me.subeme_chi_edu_fsno_label1.Size = New System.Drawing.Size(40, 12)
+        Me.subeme_chi_edu_fsno_label1.TabIndex = 7
+        Me.subeme_chi_edu_fsno_label1.Text = "お子様"
+        '
+        'subeme_chi_edu_fsno_text1
+        '
+        Me.subeme_chi_edu_fsno_text1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_1BindingSource, "child_edu_fs_no", True))
+        Me.subeme_chi_edu_fsno_text1.Location = New System.Drawing.Point(51, 8)
+        Me.subeme_chi_edu_fsno_text1.Name = "subeme_chi_edu_fsno_text1"
+        Me.subeme_chi_edu_fsno_text1.Size = New System.Drawing.Size(90, 12)
+        Me.subeme_chi_edu_fsno_text1.TabIndex = 8
+        '
+        'subeme_chi_edu_school_val_panel1
+        '
+        Me.subeme_chi_edu_school_val_panel1.Controls.Add(Me.subeme_chi_edu_ele_school_val1)
+        Me.subeme_chi_edu_school_val_panel1.Controls.Add(Me.subeme_chi_edu_kind_school_val1)
+        Me.subeme_chi_edu_school_val_panel1.Controls.Add(Me.subeme_chi_edu_colleges_val_label1)
+        Me.subeme_chi_edu_school_val_panel1.Controls.Add(Me.subeme_chi_edu_college_val_det_btn1)
+        Me.subeme_chi_edu_school_val_panel1.Controls.Add(Me.subeme_chi_edu_college_val_label1)
+        Me.subeme_chi_edu_school_val_panel1.Controls.Add(Me.subeme_chi_edu_high_val_det_btn1)
+        Me.subeme_chi_edu_school_val_panel1.Controls.Add(Me.subeme_chi_edu_high_val_label1)
+        Me.subeme_chi_edu_school_val_panel1.Controls.Add(Me.subeme_chi_edu_mid_val_det_btn1)
+        Me.subeme_chi_edu_school_val_panel1.Controls.Add(Me.subeme_chi_edu_mid_val_label1)
+        Me.subeme_chi_edu_school_val_panel1.Controls.Add(Me.subeme_chi_edu_ele_val_det_btn1)
+        Me.subeme_chi_edu_school_val_panel1.Controls.Add(Me.subeme_chi_edu_ele_val_label1)
+        Me.subeme_chi_edu_school_val_panel1.Controls.Add(Me.subeme_chi_edu_kind_val_det_btn1)
+        Me.subeme_chi_edu_school_val_panel1.Controls.Add(Me.subeme_chi_edu_kind_val_label1)
+        Me.subeme_chi_edu_school_val_panel1.Controls.Add(Me.subeme_chi_edu_school_val_label1)
+        Me.subeme_chi_edu_school_val_panel1.Controls.Add(Me.subeme_chi_edu_high_school_val1)
+        Me.subeme_chi_edu_school_val_panel1.Controls.Add(Me.subeme_chi_edu_mid_school_val1)
+        Me.subeme_chi_edu_school_val_panel1.Controls.Add(Me.subeme_chi_edu_college_school_val1)
+        Me.subeme_chi_edu_school_val_panel1.Location = New System.Drawing.Point(3, 74)
+        Me.subeme_chi_edu_school_val_panel1.Name = "subeme_chi_edu_school_val_panel1"
+        Me.subeme_chi_edu_school_val_panel1.Size = New System.Drawing.Size(845, 46)
+        Me.subeme_chi_edu_school_val_panel1.TabIndex = 9
+        '
+        'subeme_chi_edu_ele_school_val1
+        '
+        Me.subeme_chi_edu_ele_school_val1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_1BindingSource, "ele_school_val", True))
+        Me.subeme_chi_edu_ele_school_val1.Location = New System.Drawing.Point(180, 19)
+        Me.subeme_chi_edu_ele_school_val1.Name = "subeme_chi_edu_ele_school_val1"
+        Me.subeme_chi_edu_ele_school_val1.Size = New System.Drawing.Size(58, 19)
+        Me.subeme_chi_edu_ele_school_val1.TabIndex = 0
+        '
+        'subeme_chi_edu_kind_school_val1
+        '
+        Me.subeme_chi_edu_kind_school_val1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_1BindingSource, "kind_school_val", True))
+        Me.subeme_chi_edu_kind_school_val1.Location = New System.Drawing.Point(70, 19)
+        Me.subeme_chi_edu_kind_school_val1.Name = "subeme_chi_edu_kind_school_val1"
+        Me.subeme_chi_edu_kind_school_val1.Size = New System.Drawing.Size(58, 19)
+        Me.subeme_chi_edu_kind_school_val1.TabIndex = 1
+        '
+        'subeme_chi_edu_colleges_val_label1
+        '
+        Me.subeme_chi_edu_colleges_val_label1.AutoSize = True
+        Me.subeme_chi_edu_colleges_val_label1.Location = New System.Drawing.Point(620, 3)
+        Me.subeme_chi_edu_colleges_val_label1.Name = "subeme_chi_edu_colleges_val_label1"
+        Me.subeme_chi_edu_colleges_val_label1.Size = New System.Drawing.Size(100, 12)
+        Me.subeme_chi_edu_colleges_val_label1.TabIndex = 2
+        Me.subeme_chi_edu_colleges_val_label1.Text = "大学等"
+        '
+        'subeme_chi_edu_college_val_det_btn1
+        '
+        Me.subeme_chi_edu_college_val_det_btn1.Location = New System.Drawing.Point(570, 18)
+        Me.subeme_chi_edu_college_val_det_btn1.Name = "subeme_chi_edu_college_val_det_btn1"
+        Me.subeme_chi_edu_college_val_det_btn1.Size = New System.Drawing.Size(40, 21)
+        Me.subeme_chi_edu_college_val_det_btn1.TabIndex = 3
+        Me.subeme_chi_edu_college_val_det_btn1.Text = "詳細"
+        Me.subeme_chi_edu_college_val_det_btn1.UseVisualStyleBackColor = True
+        '
+        'subeme_chi_edu_college_val_label1
+        '
+        Me.subeme_chi_edu_college_val_label1.AutoSize = True
+        Me.subeme_chi_edu_college_val_label1.Location = New System.Drawing.Point(510, 3)
+        Me.subeme_chi_edu_college_val_label1.Name = "subeme_chi_edu_college_val_label1"
+        Me.subeme_chi_edu_college_val_label1.Size = New System.Drawing.Size(100, 12)
+        Me.subeme_chi_edu_college_val_label1.TabIndex = 4
+        Me.subeme_chi_edu_college_val_label1.Text = "大学"
+        '
+        'subeme_chi_edu_high_val_det_btn1
+        '
+        Me.subeme_chi_edu_high_val_det_btn1.Location = New System.Drawing.Point(460, 18)
+        Me.subeme_chi_edu_high_val_det_btn1.Name = "subeme_chi_edu_high_val_det_btn1"
+        Me.subeme_chi_edu_high_val_det_btn1.Size = New System.Drawing.Size(40, 21)
+        Me.subeme_chi_edu_high_val_det_btn1.TabIndex = 5
+        Me.subeme_chi_edu_high_val_det_btn1.Text = "詳細"
+        Me.subeme_chi_edu_high_val_det_btn1.UseVisualStyleBackColor = True
+        '
+        'subeme_chi_edu_high_val_label1
+        '
+        Me.subeme_chi_edu_high_val_label1.AutoSize = True
+        Me.subeme_chi_edu_high_val_label1.Location = New System.Drawing.Point(400, 3)
+        Me.subeme_chi_edu_high_val_label1.Name = "subeme_chi_edu_high_val_label1"
+        Me.subeme_chi_edu_high_val_label1.Size = New System.Drawing.Size(100, 12)
+        Me.subeme_chi_edu_high_val_label1.TabIndex = 6
+        Me.subeme_chi_edu_high_val_label1.Text = "高校"
+        '
+        'subeme_chi_edu_mid_val_det_btn1
+        '
+        Me.subeme_chi_edu_mid_val_det_btn1.Location = New System.Drawing.Point(350, 18)
+        Me.subeme_chi_edu_mid_val_det_btn1.Name = "subeme_chi_edu_mid_val_det_btn1"
+        Me.subeme_chi_edu_mid_val_det_btn1.Size = New System.Drawing.Size(40, 21)
+        Me.subeme_chi_edu_mid_val_det_btn1.TabIndex = 7
+        Me.subeme_chi_edu_mid_val_det_btn1.Text = "詳細"
+        Me.subeme_chi_edu_mid_val_det_btn1.UseVisualStyleBackColor = True
+        '
+        'subeme_chi_edu_mid_val_label1
+        '
+        Me.subeme_chi_edu_mid_val_label1.AutoSize = True
+        Me.subeme_chi_edu_mid_val_label1.Location = New System.Drawing.Point(290, 3)
+        Me.subeme_chi_edu_mid_val_label1.Name = "subeme_chi_edu_mid_val_label1"
+        Me.subeme_chi_edu_mid_val_label1.Size = New System.Drawing.Size(100, 12)
+        Me.subeme_chi_edu_mid_val_label1.TabIndex = 8
+        Me.subeme_chi_edu_mid_val_label1.Text = "中学校"
+        '
+        'subeme_chi_edu_ele_val_det_btn1
+        '
+        Me.subeme_chi_edu_ele_val_det_btn1.Location = New System.Drawing.Point(240, 18)
+        Me.subeme_chi_edu_ele_val_det_btn1.Name = "subeme_chi_edu_ele_val_det_btn1"
+        Me.subeme_chi_edu_ele_val_det_btn1.Size = New System.Drawing.Size(40, 21)
+        Me.subeme_chi_edu_ele_val_det_btn1.TabIndex = 9
+        Me.subeme_chi_edu_ele_val_det_btn1.Text = "詳細"
+        Me.subeme_chi_edu_ele_val_det_btn1.UseVisualStyleBackColor = True
+        '
+        'subeme_chi_edu_ele_val_label1
+        '
+        Me.subeme_chi_edu_ele_val_label1.AutoSize = True
+        Me.subeme_chi_edu_ele_val_label1.Location = New System.Drawing.Point(180, 3)
+        Me.subeme_chi_edu_ele_val_label1.Name = "subeme_chi_edu_ele_val_label1"
+        Me.subeme_chi_edu_ele_val_label1.Size = New System.Drawing.Size(100, 12)
+        Me.subeme_chi_edu_ele_val_label1.TabIndex = 10
+        Me.subeme_chi_edu_ele_val_label1.Text = "小学校"
+        '
+        'subeme_chi_edu_kind_val_det_btn1
+        '
+        Me.subeme_chi_edu_kind_val_det_btn1.Location = New System.Drawing.Point(130, 18)
+        Me.subeme_chi_edu_kind_val_det_btn1.Name = "subeme_chi_edu_kind_val_det_btn1"
+        Me.subeme_chi_edu_kind_val_det_btn1.Size = New System.Drawing.Size(40, 21)
+        Me.subeme_chi_edu_kind_val_det_btn1.TabIndex = 11
+        Me.subeme_chi_edu_kind_val_det_btn1.Text = "詳細"
+        Me.subeme_chi_edu_kind_val_det_btn1.UseVisualStyleBackColor = True
+        '
+        'subeme_chi_edu_kind_val_label1
+        '
+        Me.subeme_chi_edu_kind_val_label1.AutoSize = True
+        Me.subeme_chi_edu_kind_val_label1.Location = New System.Drawing.Point(70, 3)
+        Me.subeme_chi_edu_kind_val_label1.Name = "subeme_chi_edu_kind_val_label1"
+        Me.subeme_chi_edu_kind_val_label1.Size = New System.Drawing.Size(100, 12)
+        Me.subeme_chi_edu_kind_val_label1.TabIndex = 12
+        Me.subeme_chi_edu_kind_val_label1.Text = "幼稚園"
+        '
+        'subeme_chi_edu_school_val_label1
+        '
+        Me.subeme_chi_edu_school_val_label1.AutoSize = True
+        Me.subeme_chi_edu_school_val_label1.Location = New System.Drawing.Point(5, 24)
+        Me.subeme_chi_edu_school_val_label1.Name = "subeme_chi_edu_school_val_label1"
+        Me.subeme_chi_edu_school_val_label1.Size = New System.Drawing.Size(60, 12)
+        Me.subeme_chi_edu_school_val_label1.TabIndex = 13
+        Me.subeme_chi_edu_school_val_label1.Text = "教育費"
+        '
+        'subeme_chi_edu_high_school_val1
+        '
+        Me.subeme_chi_edu_high_school_val1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_1BindingSource, "high_school_val", True))
+        Me.subeme_chi_edu_high_school_val1.Location = New System.Drawing.Point(400, 19)
+        Me.subeme_chi_edu_high_school_val1.Name = "subeme_chi_edu_high_school_val1"
+        Me.subeme_chi_edu_high_school_val1.Size = New System.Drawing.Size(58, 19)
+        Me.subeme_chi_edu_high_school_val1.TabIndex = 14
+        '
+        'subeme_chi_edu_mid_school_val1
+        '
+        Me.subeme_chi_edu_mid_school_val1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_1BindingSource, "mid_school_val", True))
+        Me.subeme_chi_edu_mid_school_val1.Location = New System.Drawing.Point(290, 19)
+        Me.subeme_chi_edu_mid_school_val1.Name = "subeme_chi_edu_mid_school_val1"
+        Me.subeme_chi_edu_mid_school_val1.Size = New System.Drawing.Size(58, 19)
+        Me.subeme_chi_edu_mid_school_val1.TabIndex = 15
+        '
+        'subeme_chi_edu_college_school_val1
+        '
+        Me.subeme_chi_edu_college_school_val1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_1BindingSource, "univ_school_val", True))
+        Me.subeme_chi_edu_college_school_val1.Location = New System.Drawing.Point(510, 19)
+        Me.subeme_chi_edu_college_school_val1.Name = "subeme_chi_edu_college_school_val1"
+        Me.subeme_chi_edu_college_school_val1.Size = New System.Drawing.Size(58, 19)
+        Me.subeme_chi_edu_college_school_val1.TabIndex = 16
+        '
+        'subeme_chi_edu_school_type_panel1
+        '
+        Me.subeme_chi_edu_school_type_panel1.Controls.Add(Me.subeme_chi_edu_area_mno1)
+        Me.subeme_chi_edu_school_type_panel1.Controls.Add(Me.subeme_chi_edu_area_label1)
+        Me.subeme_chi_edu_school_type_panel1.Controls.Add(Me.subeme_chi_edu_study_mno1)
+        Me.subeme_chi_edu_school_type_panel1.Controls.Add(Me.subeme_chi_edu_colleges_label1)
+        Me.subeme_chi_edu_school_type_panel1.Controls.Add(Me.subeme_chi_edu_college_mno1)
+        Me.subeme_chi_edu_school_type_panel1.Controls.Add(Me.subeme_chi_edu_high_school_mno1)
+        Me.subeme_chi_edu_school_type_panel1.Controls.Add(Me.subeme_chi_edu_mid_school_mno1)
+        Me.subeme_chi_edu_school_type_panel1.Controls.Add(Me.subeme_chi_edu_ele_school_mno1)
+        Me.subeme_chi_edu_school_type_panel1.Controls.Add(Me.subeme_chi_edu_kind_school_mno1)
+        Me.subeme_chi_edu_school_type_panel1.Controls.Add(Me.subeme_chi_edu_school_type_label1)
+        Me.subeme_chi_edu_school_type_panel1.Controls.Add(Me.subeme_chi_edu_college_label1)
+        Me.subeme_chi_edu_school_type_panel1.Controls.Add(Me.subeme_chi_edu_high_school_label1)
+        Me.subeme_chi_edu_school_type_panel1.Controls.Add(Me.subeme_chi_edu_mid_school_label1)
+        Me.subeme_chi_edu_school_type_panel1.Controls.Add(Me.subeme_chi_edu_ele_school_label1)
+        Me.subeme_chi_edu_school_type_panel1.Controls.Add(Me.subeme_chi_edu_kind_school_label1)
+        Me.subeme_chi_edu_school_type_panel1.Location = New System.Drawing.Point(3, 26)
+        Me.subeme_chi_edu_school_type_panel1.Name = "subeme_chi_edu_school_type_panel1"
+        Me.subeme_chi_edu_school_type_panel1.Size = New System.Drawing.Size(941, 46)
+        Me.subeme_chi_edu_school_type_panel1.TabIndex = 10
+        '
+        'subeme_chi_edu_area_mno1
+        '
+        Me.subeme_chi_edu_area_mno1.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl2_1BindingSource, "area_mno", True))
+        Me.subeme_chi_edu_area_mno1.DataSource = Me.Areamst2BindingSource1
+        Me.subeme_chi_edu_area_mno1.DisplayMember = "area_name"
+        Me.subeme_chi_edu_area_mno1.FormattingEnabled = True
+        Me.subeme_chi_edu_area_mno1.Location = New System.Drawing.Point(730, 19)
+        Me.subeme_chi_edu_area_mno1.Name = "subeme_chi_edu_area_mno1"
+        Me.subeme_chi_edu_area_mno1.Size = New System.Drawing.Size(100, 20)
+        Me.subeme_chi_edu_area_mno1.TabIndex = 0
+        Me.subeme_chi_edu_area_mno1.ValueMember = "area_name"
+        '
+        'subeme_chi_edu_area_label1
+        '
+        Me.subeme_chi_edu_area_label1.AutoSize = True
+        Me.subeme_chi_edu_area_label1.Location = New System.Drawing.Point(730, 3)
+        Me.subeme_chi_edu_area_label1.Name = "subeme_chi_edu_area_label1"
+        Me.subeme_chi_edu_area_label1.Size = New System.Drawing.Size(100, 12)
+        Me.subeme_chi_edu_area_label1.TabIndex = 1
+        Me.subeme_chi_edu_area_label1.Text = "住まい"
+        '
+        'subeme_chi_edu_study_mno1
+        '
+        Me.subeme_chi_edu_study_mno1.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl2_1BindingSource, "study_mno", True))
+        Me.subeme_chi_edu_study_mno1.DataSource = Me.Studymst2BindingSource1
+        Me.subeme_chi_edu_study_mno1.DisplayMember = "study_name"
+        Me.subeme_chi_edu_study_mno1.FormattingEnabled = True
+        Me.subeme_chi_edu_study_mno1.Location = New System.Drawing.Point(620, 19)
+        Me.subeme_chi_edu_study_mno1.Name = "subeme_chi_edu_study_mno1"
+        Me.subeme_chi_edu_study_mno1.Size = New System.Drawing.Size(100, 20)
+        Me.subeme_chi_edu_study_mno1.TabIndex = 2
+        Me.subeme_chi_edu_study_mno1.ValueMember = "study_name"
+        '
+        'subeme_chi_edu_colleges_label1
+        '
+        Me.subeme_chi_edu_colleges_label1.AutoSize = True
+        Me.subeme_chi_edu_colleges_label1.Location = New System.Drawing.Point(620, 3)
+        Me.subeme_chi_edu_colleges_label1.Name = "subeme_chi_edu_colleges_label1"
+        Me.subeme_chi_edu_colleges_label1.Size = New System.Drawing.Size(100, 12)
+        Me.subeme_chi_edu_colleges_label1.TabIndex = 3
+        Me.subeme_chi_edu_colleges_label1.Text = "学部"
+        '
+        'subeme_chi_edu_college_mno1
+        '
+        Me.subeme_chi_edu_college_mno1.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl2_1BindingSource, "collenge_mno", True))
+        Me.subeme_chi_edu_college_mno1.DataSource = Me.Collengemst2BindingSource1
+        Me.subeme_chi_edu_college_mno1.DisplayMember = "collenge_name"
+        Me.subeme_chi_edu_college_mno1.FormattingEnabled = True
+        Me.subeme_chi_edu_college_mno1.Location = New System.Drawing.Point(510, 19)
+        Me.subeme_chi_edu_college_mno1.Name = "subeme_chi_edu_college_mno1"
+        Me.subeme_chi_edu_college_mno1.Size = New System.Drawing.Size(100, 20)
+        Me.subeme_chi_edu_college_mno1.TabIndex = 4
+        Me.subeme_chi_edu_college_mno1.ValueMember = "collenge_name"
+        '
+        'subeme_chi_edu_high_school_mno1
+        '
+        Me.subeme_chi_edu_high_school_mno1.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl2_1BindingSource, "high_school_mno", True))
+        Me.subeme_chi_edu_high_school_mno1.DataSource = Me.SchoolmstseBindingSource
+        Me.subeme_chi_edu_high_school_mno1.DisplayMember = "school_name"
+        Me.subeme_chi_edu_high_school_mno1.FormattingEnabled = True
+        Me.subeme_chi_edu_high_school_mno1.Location = New System.Drawing.Point(400, 19)
+        Me.subeme_chi_edu_high_school_mno1.Name = "subeme_chi_edu_high_school_mno1"
+        Me.subeme_chi_edu_high_school_mno1.Size = New System.Drawing.Size(100, 20)
+        Me.subeme_chi_edu_high_school_mno1.TabIndex = 5
+        Me.subeme_chi_edu_high_school_mno1.ValueMember = "school_name"
+        '
+        'subeme_chi_edu_mid_school_mno1
+        '
+        Me.subeme_chi_edu_mid_school_mno1.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl2_1BindingSource, "mid_school_mno", True))
+        Me.subeme_chi_edu_mid_school_mno1.DataSource = Me.Schoolmstse1BindingSource1
+        Me.subeme_chi_edu_mid_school_mno1.DisplayMember = "school_name"
+        Me.subeme_chi_edu_mid_school_mno1.FormattingEnabled = True
+        Me.subeme_chi_edu_mid_school_mno1.Location = New System.Drawing.Point(290, 19)
+        Me.subeme_chi_edu_mid_school_mno1.Name = "subeme_chi_edu_mid_school_mno1"
+        Me.subeme_chi_edu_mid_school_mno1.Size = New System.Drawing.Size(100, 20)
+        Me.subeme_chi_edu_mid_school_mno1.TabIndex = 6
+        Me.subeme_chi_edu_mid_school_mno1.ValueMember = "school_name"
+        '
+        'subeme_chi_edu_ele_school_mno1
+        '
+        Me.subeme_chi_edu_ele_school_mno1.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl2_1BindingSource, "ele_school_mno", True))
+        Me.subeme_chi_edu_ele_school_mno1.DataSource = Me.Schoolmstse2BindingSource1
+        Me.subeme_chi_edu_ele_school_mno1.DisplayMember = "school_name"
+        Me.subeme_chi_edu_ele_school_mno1.FormattingEnabled = True
+        Me.subeme_chi_edu_ele_school_mno1.Location = New System.Drawing.Point(180, 19)
+        Me.subeme_chi_edu_ele_school_mno1.Name = "subeme_chi_edu_ele_school_mno1"
+        Me.subeme_chi_edu_ele_school_mno1.Size = New System.Drawing.Size(100, 20)
+        Me.subeme_chi_edu_ele_school_mno1.TabIndex = 7
+        Me.subeme_chi_edu_ele_school_mno1.ValueMember = "school_name"
+        '
+        'subeme_chi_edu_kind_school_mno1
+        '
+        Me.subeme_chi_edu_kind_school_mno1.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl2_1BindingSource, "kind_school_mno", True))
+        Me.subeme_chi_edu_kind_school_mno1.DataSource = Me.Schoolmstse3BindingSource1
+        Me.subeme_chi_edu_kind_school_mno1.DisplayMember = "school_name"
+        Me.subeme_chi_edu_kind_school_mno1.FormattingEnabled = True
+        Me.subeme_chi_edu_kind_school_mno1.Location = New System.Drawing.Point(70, 19)
+        Me.subeme_chi_edu_kind_school_mno1.Name = "subeme_chi_edu_kind_school_mno1"
+        Me.subeme_chi_edu_kind_school_mno1.Size = New System.Drawing.Size(100, 20)
+        Me.subeme_chi_edu_kind_school_mno1.TabIndex = 8
+        Me.subeme_chi_edu_kind_school_mno1.ValueMember = "school_name"
+        '
+        'subeme_chi_edu_school_type_label1
+        '
+        Me.subeme_chi_edu_school_type_label1.AutoSize = True
+        Me.subeme_chi_edu_school_type_label1.Location = New System.Drawing.Point(5, 24)
+        Me.subeme_chi_edu_school_type_label1.Name = "subeme_chi_edu_school_type_label1"
+        Me.subeme_chi_edu_school_type_label1.Size = New System.Drawing.Size(60, 12)
+        Me.subeme_chi_edu_school_type_label1.TabIndex = 9
+        Me.subeme_chi_edu_school_type_label1.Text = "学校種別"
+        '
+        'subeme_chi_edu_college_label1
+        '
+        Me.subeme_chi_edu_college_label1.AutoSize = True
+        Me.subeme_chi_edu_college_label1.Location = New System.Drawing.Point(510, 3)
+        Me.subeme_chi_edu_college_label1.Name = "subeme_chi_edu_college_label1"
+        Me.subeme_chi_edu_college_label1.Size = New System.Drawing.Size(100, 12)
+        Me.subeme_chi_edu_college_label1.TabIndex = 10
+        Me.subeme_chi_edu_college_label1.Text = "大学"
+        '
+        'subeme_chi_edu_high_school_label1
+        '
+        Me.subeme_chi_edu_high_school_label1.AutoSize = True
+        Me.subeme_chi_edu_high_school_label1.Location = New System.Drawing.Point(400, 3)
+        Me.subeme_chi_edu_high_school_label1.Name = "subeme_chi_edu_high_school_label1"
+        Me.subeme_chi_edu_high_school_label1.Size = New System.Drawing.Size(100, 12)
+        Me.subeme_chi_edu_high_school_label1.TabIndex = 11
+        Me.subeme_chi_edu_high_school_label1.Text = "高校"
+        '
+        'subeme_chi_edu_mid_school_label1
+        '
+        Me.subeme_chi_edu_mid_school_label1.AutoSize = True
+        Me.subeme_chi_edu_mid_school_label1.Location = New System.Drawing.Point(290, 3)
+        Me.subeme_chi_edu_mid_school_label1.Name = "subeme_chi_edu_mid_school_label1"
+        Me.subeme_chi_edu_mid_school_label1.Size = New System.Drawing.Size(100, 12)
+        Me.subeme_chi_edu_mid_school_label1.TabIndex = 12
+        Me.subeme_chi_edu_mid_school_label1.Text = "中学校"
+        '
+        'subeme_chi_edu_ele_school_label1
+        '
+        Me.subeme_chi_edu_ele_school_label1.AutoSize = True
+        Me.subeme_chi_edu_ele_school_label1.Location = New System.Drawing.Point(180, 3)
+        Me.subeme_chi_edu_ele_school_label1.Name = "subeme_chi_edu_ele_school_label1"
+        Me.subeme_chi_edu_ele_school_label1.Size = New System.Drawing.Size(100, 12)
+        Me.subeme_chi_edu_ele_school_label1.TabIndex = 13
+        Me.subeme_chi_edu_ele_school_label1.Text = "小学校"
+        '
+        'subeme_chi_edu_kind_school_label1
+        '
+        Me.subeme_chi_edu_kind_school_label1.AutoSize = True
+        Me.subeme_chi_edu_kind_school_label1.Location = New System.Drawing.Point(70, 3)
+        Me.subeme_chi_edu_kind_school_label1.Name = "subeme_chi_edu_kind_school_label1"
+        Me.subeme_chi_edu_kind_school_label1.Size = New System.Drawing.Size(100, 12)
+        Me.subeme_chi_edu_kind_school_label1.TabIndex = 14
+        Me.subeme_chi_edu_kind_school_label1.Text = "幼稚園"
+        '
+        'subeme_chi_edu_all_val_panel1
+        '
+        Me.subeme_chi_edu_all_val_panel1.Controls.Add(Me.subeme_chi_edu_all_vals_label1)
+        Me.subeme_chi_edu_all_val_panel1.Controls.Add(Me.subeme_chi_edu_all_val_label1)
+        Me.subeme_chi_edu_all_val_panel1.Controls.Add(Me.subeme_chi_edu_all_upval_label1)
+        Me.subeme_chi_edu_all_val_panel1.Location = New System.Drawing.Point(851, 74)
+        Me.subeme_chi_edu_all_val_panel1.Name = "subeme_chi_edu_all_val_panel1"
+        Me.subeme_chi_edu_all_val_panel1.Size = New System.Drawing.Size(91, 46)
+        Me.subeme_chi_edu_all_val_panel1.TabIndex = 11
+        '
+        'subeme_chi_edu_all_vals_label1
+        '
+        Me.subeme_chi_edu_all_vals_label1.AutoSize = True
+        Me.subeme_chi_edu_all_vals_label1.Location = New System.Drawing.Point(3, 3)
+        Me.subeme_chi_edu_all_vals_label1.Name = "subeme_chi_edu_all_vals_label1"
+        Me.subeme_chi_edu_all_vals_label1.Size = New System.Drawing.Size(60, 12)
+        Me.subeme_chi_edu_all_vals_label1.TabIndex = 0
+        Me.subeme_chi_edu_all_vals_label1.Text = "合計金額"
+        '
+        'subeme_chi_edu_all_val_label1
+        '
+        Me.subeme_chi_edu_all_val_label1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_1BindingSource, "all_val", True))
+        Me.subeme_chi_edu_all_val_label1.Location = New System.Drawing.Point(3, 17)
+        Me.subeme_chi_edu_all_val_label1.Name = "subeme_chi_edu_all_val_label1"
+        Me.subeme_chi_edu_all_val_label1.Size = New System.Drawing.Size(80, 12)
+        Me.subeme_chi_edu_all_val_label1.TabIndex = 1
+        '
+        'subeme_chi_edu_all_upval_label1
+        '
+        Me.subeme_chi_edu_all_upval_label1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_1BindingSource, "upall_val", True))
+        Me.subeme_chi_edu_all_upval_label1.Location = New System.Drawing.Point(3, 30)
+        Me.subeme_chi_edu_all_upval_label1.Name = "subeme_chi_edu_all_upval_label1"
+        Me.subeme_chi_edu_all_upval_label1.Size = New System.Drawing.Size(80, 12)
+        Me.subeme_chi_edu_all_upval_label1.TabIndex = 2
         '
         'subeme_chi_edu2
         '
@@ -7027,10 +4672,11 @@ Partial Class Form1
         Me.subeme_chi_edu2.Controls.Add(Me.subeme_chi_edu_school_val_panel2)
         Me.subeme_chi_edu2.Controls.Add(Me.subeme_chi_edu_school_type_panel2)
         Me.subeme_chi_edu2.Controls.Add(Me.subeme_chi_edu_all_val_panel2)
-        Me.subeme_chi_edu2.Location = New System.Drawing.Point(6, 806)
+        Me.subeme_chi_edu2.Dock = System.Windows.Forms.DockStyle.Top
+        Me.subeme_chi_edu2.Location = New System.Drawing.Point(6, 166)
         Me.subeme_chi_edu2.Name = "subeme_chi_edu2"
         Me.subeme_chi_edu2.Size = New System.Drawing.Size(951, 124)
-        Me.subeme_chi_edu2.TabIndex = 8
+        Me.subeme_chi_edu2.TabIndex = 3
         '
         'subeme_chi_edu_grade_label2
         '
@@ -7124,7 +4770,6 @@ Partial Class Form1
         Me.subeme_chi_edu_school_val_panel2.Controls.Add(Me.subeme_chi_edu_kind_val_det_btn2)
         Me.subeme_chi_edu_school_val_panel2.Controls.Add(Me.subeme_chi_edu_kind_val_label2)
         Me.subeme_chi_edu_school_val_panel2.Controls.Add(Me.subeme_chi_edu_school_val_label2)
-        Me.subeme_chi_edu_school_val_panel2.Controls.Add(Me.subeme_chi_edu_all_val_label2)
         Me.subeme_chi_edu_school_val_panel2.Controls.Add(Me.subeme_chi_edu_ele_school_val2)
         Me.subeme_chi_edu_school_val_panel2.Controls.Add(Me.subeme_chi_edu_mid_school_val2)
         Me.subeme_chi_edu_school_val_panel2.Controls.Add(Me.subeme_chi_edu_high_school_val2)
@@ -7251,21 +4896,13 @@ Partial Class Form1
         Me.subeme_chi_edu_school_val_label2.TabIndex = 12
         Me.subeme_chi_edu_school_val_label2.Text = "教育費"
         '
-        'subeme_chi_edu_all_val_label2
-        '
-        Me.subeme_chi_edu_all_val_label2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_2BindingSource, "all_val", True))
-        Me.subeme_chi_edu_all_val_label2.Location = New System.Drawing.Point(3, 17)
-        Me.subeme_chi_edu_all_val_label2.Name = "subeme_chi_edu_all_val_label2"
-        Me.subeme_chi_edu_all_val_label2.Size = New System.Drawing.Size(80, 12)
-        Me.subeme_chi_edu_all_val_label2.TabIndex = 13
-        '
         'subeme_chi_edu_ele_school_val2
         '
         Me.subeme_chi_edu_ele_school_val2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_2BindingSource, "ele_school_val", True))
         Me.subeme_chi_edu_ele_school_val2.Location = New System.Drawing.Point(180, 19)
         Me.subeme_chi_edu_ele_school_val2.Name = "subeme_chi_edu_ele_school_val2"
         Me.subeme_chi_edu_ele_school_val2.Size = New System.Drawing.Size(58, 19)
-        Me.subeme_chi_edu_ele_school_val2.TabIndex = 14
+        Me.subeme_chi_edu_ele_school_val2.TabIndex = 13
         '
         'subeme_chi_edu_mid_school_val2
         '
@@ -7273,7 +4910,7 @@ Partial Class Form1
         Me.subeme_chi_edu_mid_school_val2.Location = New System.Drawing.Point(290, 19)
         Me.subeme_chi_edu_mid_school_val2.Name = "subeme_chi_edu_mid_school_val2"
         Me.subeme_chi_edu_mid_school_val2.Size = New System.Drawing.Size(58, 19)
-        Me.subeme_chi_edu_mid_school_val2.TabIndex = 15
+        Me.subeme_chi_edu_mid_school_val2.TabIndex = 14
         '
         'subeme_chi_edu_high_school_val2
         '
@@ -7281,7 +4918,7 @@ Partial Class Form1
         Me.subeme_chi_edu_high_school_val2.Location = New System.Drawing.Point(400, 19)
         Me.subeme_chi_edu_high_school_val2.Name = "subeme_chi_edu_high_school_val2"
         Me.subeme_chi_edu_high_school_val2.Size = New System.Drawing.Size(58, 19)
-        Me.subeme_chi_edu_high_school_val2.TabIndex = 16
+        Me.subeme_chi_edu_high_school_val2.TabIndex = 15
         '
         'subeme_chi_edu_college_school_val2
         '
@@ -7289,14 +4926,14 @@ Partial Class Form1
         Me.subeme_chi_edu_college_school_val2.Location = New System.Drawing.Point(510, 19)
         Me.subeme_chi_edu_college_school_val2.Name = "subeme_chi_edu_college_school_val2"
         Me.subeme_chi_edu_college_school_val2.Size = New System.Drawing.Size(58, 19)
-        Me.subeme_chi_edu_college_school_val2.TabIndex = 17
+        Me.subeme_chi_edu_college_school_val2.TabIndex = 16
         '
         'subeme_chi_edu_school_test_val_btn2
         '
         Me.subeme_chi_edu_school_test_val_btn2.Location = New System.Drawing.Point(620, 17)
         Me.subeme_chi_edu_school_test_val_btn2.Name = "subeme_chi_edu_school_test_val_btn2"
         Me.subeme_chi_edu_school_test_val_btn2.Size = New System.Drawing.Size(100, 23)
-        Me.subeme_chi_edu_school_test_val_btn2.TabIndex = 18
+        Me.subeme_chi_edu_school_test_val_btn2.TabIndex = 17
         Me.subeme_chi_edu_school_test_val_btn2.Text = "教育費参考資料"
         Me.subeme_chi_edu_school_test_val_btn2.UseVisualStyleBackColor = True
         '
@@ -7481,6 +5118,7 @@ Partial Class Form1
         'subeme_chi_edu_all_val_panel2
         '
         Me.subeme_chi_edu_all_val_panel2.Controls.Add(Me.subeme_chi_edu_all_vals_label2)
+        Me.subeme_chi_edu_all_val_panel2.Controls.Add(Me.subeme_chi_edu_all_val_label2)
         Me.subeme_chi_edu_all_val_panel2.Controls.Add(Me.subeme_chi_edu_all_upval_label2)
         Me.subeme_chi_edu_all_val_panel2.Location = New System.Drawing.Point(851, 74)
         Me.subeme_chi_edu_all_val_panel2.Name = "subeme_chi_edu_all_val_panel2"
@@ -7496,499 +5134,2979 @@ Partial Class Form1
         Me.subeme_chi_edu_all_vals_label2.TabIndex = 0
         Me.subeme_chi_edu_all_vals_label2.Text = "合計金額"
         '
+        'subeme_chi_edu_all_val_label2
+        '
+        Me.subeme_chi_edu_all_val_label2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_2BindingSource, "all_val", True))
+        Me.subeme_chi_edu_all_val_label2.Location = New System.Drawing.Point(3, 17)
+        Me.subeme_chi_edu_all_val_label2.Name = "subeme_chi_edu_all_val_label2"
+        Me.subeme_chi_edu_all_val_label2.Size = New System.Drawing.Size(80, 12)
+        Me.subeme_chi_edu_all_val_label2.TabIndex = 1
+        '
         'subeme_chi_edu_all_upval_label2
         '
         Me.subeme_chi_edu_all_upval_label2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_2BindingSource, "upall_val", True))
         Me.subeme_chi_edu_all_upval_label2.Location = New System.Drawing.Point(3, 30)
         Me.subeme_chi_edu_all_upval_label2.Name = "subeme_chi_edu_all_upval_label2"
         Me.subeme_chi_edu_all_upval_label2.Size = New System.Drawing.Size(80, 12)
-        Me.subeme_chi_edu_all_upval_label2.TabIndex = 1
-        '
-        'subeme_chi_edu1
-        '
-        Me.subeme_chi_edu1.Controls.Add(Me.subeme_chi_edu_grade_label1)
-        Me.subeme_chi_edu1.Controls.Add(Me.subeme_chi_edu_year_label1)
-        Me.subeme_chi_edu1.Controls.Add(Me.subeme_chi_edu_year_text1)
-        Me.subeme_chi_edu1.Controls.Add(Me.subeme_chi_edu_status_label1)
-        Me.subeme_chi_edu1.Controls.Add(Me.subeme_chi_edu_status_combo1)
-        Me.subeme_chi_edu1.Controls.Add(Me.subeme_chi_edu_fs_age_label1)
-        Me.subeme_chi_edu1.Controls.Add(Me.subeme_chi_edu_age_label1)
-        Me.subeme_chi_edu1.Controls.Add(Me.subeme_chi_edu_fsno_label1)
-        Me.subeme_chi_edu1.Controls.Add(Me.subeme_chi_edu_fsno_text1)
-        Me.subeme_chi_edu1.Controls.Add(Me.subeme_chi_edu_school_val_panel1)
-        Me.subeme_chi_edu1.Controls.Add(Me.subeme_chi_edu_school_type_panel1)
-        Me.subeme_chi_edu1.Controls.Add(Me.subeme_chi_edu_all_val_panel1)
-        Me.subeme_chi_edu1.Location = New System.Drawing.Point(6, 934)
-        Me.subeme_chi_edu1.Name = "subeme_chi_edu1"
-        Me.subeme_chi_edu1.Size = New System.Drawing.Size(951, 124)
-        Me.subeme_chi_edu1.TabIndex = 9
-        '
-        'subeme_chi_edu_grade_label1
-        '
-        Me.subeme_chi_edu_grade_label1.AutoSize = True
-        Me.subeme_chi_edu_grade_label1.Location = New System.Drawing.Point(413, 8)
-        Me.subeme_chi_edu_grade_label1.Name = "subeme_chi_edu_grade_label1"
-        Me.subeme_chi_edu_grade_label1.Size = New System.Drawing.Size(30, 12)
-        Me.subeme_chi_edu_grade_label1.TabIndex = 0
-        Me.subeme_chi_edu_grade_label1.Text = "年生"
-        '
-        'subeme_chi_edu_year_label1
-        '
-        Me.subeme_chi_edu_year_label1.AutoSize = True
-        Me.subeme_chi_edu_year_label1.Location = New System.Drawing.Point(351, 8)
-        Me.subeme_chi_edu_year_label1.Name = "subeme_chi_edu_year_label1"
-        Me.subeme_chi_edu_year_label1.Size = New System.Drawing.Size(30, 12)
-        Me.subeme_chi_edu_year_label1.TabIndex = 1
-        Me.subeme_chi_edu_year_label1.Text = "学年"
-        '
-        'subeme_chi_edu_year_text1
-        '
-        Me.subeme_chi_edu_year_text1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_1BindingSource, "sch_status_grade", True))
-        Me.subeme_chi_edu_year_text1.Location = New System.Drawing.Point(387, 8)
-        Me.subeme_chi_edu_year_text1.Name = "subeme_chi_edu_year_text1"
-        Me.subeme_chi_edu_year_text1.Size = New System.Drawing.Size(20, 12)
-        Me.subeme_chi_edu_year_text1.TabIndex = 2
-        '
-        'subeme_chi_edu_status_label1
-        '
-        Me.subeme_chi_edu_status_label1.AutoSize = True
-        Me.subeme_chi_edu_status_label1.Location = New System.Drawing.Point(229, 8)
-        Me.subeme_chi_edu_status_label1.Name = "subeme_chi_edu_status_label1"
-        Me.subeme_chi_edu_status_label1.Size = New System.Drawing.Size(50, 12)
-        Me.subeme_chi_edu_status_label1.TabIndex = 3
-        Me.subeme_chi_edu_status_label1.Text = "就学状況"
-        '
-        'subeme_chi_edu_status_combo1
-        '
-        Me.subeme_chi_edu_status_combo1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_1BindingSource, "sch_status_mno", True))
-        Me.subeme_chi_edu_status_combo1.Location = New System.Drawing.Point(285, 8)
-        Me.subeme_chi_edu_status_combo1.Name = "subeme_chi_edu_status_combo1"
-        Me.subeme_chi_edu_status_combo1.Size = New System.Drawing.Size(60, 12)
-        Me.subeme_chi_edu_status_combo1.TabIndex = 4
-        '
-        'subeme_chi_edu_fs_age_label1
-        '
-        Me.subeme_chi_edu_fs_age_label1.AutoSize = True
-        Me.subeme_chi_edu_fs_age_label1.Location = New System.Drawing.Point(183, 8)
-        Me.subeme_chi_edu_fs_age_label1.Name = "subeme_chi_edu_fs_age_label1"
-        Me.subeme_chi_edu_fs_age_label1.Size = New System.Drawing.Size(40, 12)
-        Me.subeme_chi_edu_fs_age_label1.TabIndex = 5
-        '
-        'subeme_chi_edu_age_label1
-        '
-        Me.subeme_chi_edu_age_label1.AutoSize = True
-        Me.subeme_chi_edu_age_label1.Location = New System.Drawing.Point(147, 8)
-        Me.subeme_chi_edu_age_label1.Name = "subeme_chi_edu_age_label1"
-        Me.subeme_chi_edu_age_label1.Size = New System.Drawing.Size(30, 12)
-        Me.subeme_chi_edu_age_label1.TabIndex = 6
-        Me.subeme_chi_edu_age_label1.Text = "年齢"
-        '
-        'subeme_chi_edu_fsno_label1
-        '
-        Me.subeme_chi_edu_fsno_label1.AutoSize = True
-        Me.subeme_chi_edu_fsno_label1.Location = New System.Drawing.Point(5, 8)
-        Me.subeme_chi_edu_fsno_label1.Name = "subeme_chi_edu_fsno_label1"
-        Me.subeme_chi_edu_fsno_label1.Size = New System.Drawing.Size(40, 12)
-        Me.subeme_chi_edu_fsno_label1.TabIndex = 7
-        Me.subeme_chi_edu_fsno_label1.Text = "お子様"
-        '
-        'subeme_chi_edu_fsno_text1
-        '
-        Me.subeme_chi_edu_fsno_text1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_1BindingSource, "child_edu_fs_no", True))
-        Me.subeme_chi_edu_fsno_text1.Location = New System.Drawing.Point(51, 8)
-        Me.subeme_chi_edu_fsno_text1.Name = "subeme_chi_edu_fsno_text1"
-        Me.subeme_chi_edu_fsno_text1.Size = New System.Drawing.Size(90, 12)
-        Me.subeme_chi_edu_fsno_text1.TabIndex = 8
-        '
-        'subeme_chi_edu_school_val_panel1
-        '
-        Me.subeme_chi_edu_school_val_panel1.Controls.Add(Me.subeme_chi_edu_ele_school_val1)
-        Me.subeme_chi_edu_school_val_panel1.Controls.Add(Me.subeme_chi_edu_kind_school_val1)
-        Me.subeme_chi_edu_school_val_panel1.Controls.Add(Me.subeme_chi_edu_colleges_val_label1)
-        Me.subeme_chi_edu_school_val_panel1.Controls.Add(Me.subeme_chi_edu_college_val_det_btn1)
-        Me.subeme_chi_edu_school_val_panel1.Controls.Add(Me.subeme_chi_edu_college_val_label1)
-        Me.subeme_chi_edu_school_val_panel1.Controls.Add(Me.subeme_chi_edu_high_val_det_btn1)
-        Me.subeme_chi_edu_school_val_panel1.Controls.Add(Me.subeme_chi_edu_high_val_label1)
-        Me.subeme_chi_edu_school_val_panel1.Controls.Add(Me.subeme_chi_edu_mid_val_det_btn1)
-        Me.subeme_chi_edu_school_val_panel1.Controls.Add(Me.subeme_chi_edu_mid_val_label1)
-        Me.subeme_chi_edu_school_val_panel1.Controls.Add(Me.subeme_chi_edu_ele_val_det_btn1)
-        Me.subeme_chi_edu_school_val_panel1.Controls.Add(Me.subeme_chi_edu_ele_val_label1)
-        Me.subeme_chi_edu_school_val_panel1.Controls.Add(Me.subeme_chi_edu_kind_val_det_btn1)
-        Me.subeme_chi_edu_school_val_panel1.Controls.Add(Me.subeme_chi_edu_kind_val_label1)
-        Me.subeme_chi_edu_school_val_panel1.Controls.Add(Me.subeme_chi_edu_school_val_label1)
-        Me.subeme_chi_edu_school_val_panel1.Controls.Add(Me.subeme_chi_edu_all_val_label1)
-        Me.subeme_chi_edu_school_val_panel1.Controls.Add(Me.subeme_chi_edu_high_school_val1)
-        Me.subeme_chi_edu_school_val_panel1.Controls.Add(Me.subeme_chi_edu_mid_school_val1)
-        Me.subeme_chi_edu_school_val_panel1.Controls.Add(Me.subeme_chi_edu_college_school_val1)
-        Me.subeme_chi_edu_school_val_panel1.Location = New System.Drawing.Point(3, 74)
-        Me.subeme_chi_edu_school_val_panel1.Name = "subeme_chi_edu_school_val_panel1"
-        Me.subeme_chi_edu_school_val_panel1.Size = New System.Drawing.Size(845, 46)
-        Me.subeme_chi_edu_school_val_panel1.TabIndex = 9
-        '
-        'subeme_chi_edu_ele_school_val1
-        '
-        Me.subeme_chi_edu_ele_school_val1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_1BindingSource, "ele_school_val", True))
-        Me.subeme_chi_edu_ele_school_val1.Location = New System.Drawing.Point(180, 19)
-        Me.subeme_chi_edu_ele_school_val1.Name = "subeme_chi_edu_ele_school_val1"
-        Me.subeme_chi_edu_ele_school_val1.Size = New System.Drawing.Size(58, 19)
-        Me.subeme_chi_edu_ele_school_val1.TabIndex = 0
-        '
-        'subeme_chi_edu_kind_school_val1
-        '
-        Me.subeme_chi_edu_kind_school_val1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_1BindingSource, "kind_school_val", True))
-        Me.subeme_chi_edu_kind_school_val1.Location = New System.Drawing.Point(70, 19)
-        Me.subeme_chi_edu_kind_school_val1.Name = "subeme_chi_edu_kind_school_val1"
-        Me.subeme_chi_edu_kind_school_val1.Size = New System.Drawing.Size(58, 19)
-        Me.subeme_chi_edu_kind_school_val1.TabIndex = 1
-        '
-        'subeme_chi_edu_colleges_val_label1
-        '
-        Me.subeme_chi_edu_colleges_val_label1.AutoSize = True
-        Me.subeme_chi_edu_colleges_val_label1.Location = New System.Drawing.Point(620, 3)
-        Me.subeme_chi_edu_colleges_val_label1.Name = "subeme_chi_edu_colleges_val_label1"
-        Me.subeme_chi_edu_colleges_val_label1.Size = New System.Drawing.Size(100, 12)
-        Me.subeme_chi_edu_colleges_val_label1.TabIndex = 2
-        Me.subeme_chi_edu_colleges_val_label1.Text = "大学等"
-        '
-        'subeme_chi_edu_college_val_det_btn1
-        '
-        Me.subeme_chi_edu_college_val_det_btn1.Location = New System.Drawing.Point(570, 18)
-        Me.subeme_chi_edu_college_val_det_btn1.Name = "subeme_chi_edu_college_val_det_btn1"
-        Me.subeme_chi_edu_college_val_det_btn1.Size = New System.Drawing.Size(40, 21)
-        Me.subeme_chi_edu_college_val_det_btn1.TabIndex = 3
-        Me.subeme_chi_edu_college_val_det_btn1.Text = "詳細"
-        Me.subeme_chi_edu_college_val_det_btn1.UseVisualStyleBackColor = True
-        '
-        'subeme_chi_edu_college_val_label1
-        '
-        Me.subeme_chi_edu_college_val_label1.AutoSize = True
-        Me.subeme_chi_edu_college_val_label1.Location = New System.Drawing.Point(510, 3)
-        Me.subeme_chi_edu_college_val_label1.Name = "subeme_chi_edu_college_val_label1"
-        Me.subeme_chi_edu_college_val_label1.Size = New System.Drawing.Size(100, 12)
-        Me.subeme_chi_edu_college_val_label1.TabIndex = 4
-        Me.subeme_chi_edu_college_val_label1.Text = "大学"
-        '
-        'subeme_chi_edu_high_val_det_btn1
-        '
-        Me.subeme_chi_edu_high_val_det_btn1.Location = New System.Drawing.Point(460, 18)
-        Me.subeme_chi_edu_high_val_det_btn1.Name = "subeme_chi_edu_high_val_det_btn1"
-        Me.subeme_chi_edu_high_val_det_btn1.Size = New System.Drawing.Size(40, 21)
-        Me.subeme_chi_edu_high_val_det_btn1.TabIndex = 5
-        Me.subeme_chi_edu_high_val_det_btn1.Text = "詳細"
-        Me.subeme_chi_edu_high_val_det_btn1.UseVisualStyleBackColor = True
-        '
-        'subeme_chi_edu_high_val_label1
-        '
-        Me.subeme_chi_edu_high_val_label1.AutoSize = True
-        Me.subeme_chi_edu_high_val_label1.Location = New System.Drawing.Point(400, 3)
-        Me.subeme_chi_edu_high_val_label1.Name = "subeme_chi_edu_high_val_label1"
-        Me.subeme_chi_edu_high_val_label1.Size = New System.Drawing.Size(100, 12)
-        Me.subeme_chi_edu_high_val_label1.TabIndex = 6
-        Me.subeme_chi_edu_high_val_label1.Text = "高校"
-        '
-        'subeme_chi_edu_mid_val_det_btn1
-        '
-        Me.subeme_chi_edu_mid_val_det_btn1.Location = New System.Drawing.Point(350, 18)
-        Me.subeme_chi_edu_mid_val_det_btn1.Name = "subeme_chi_edu_mid_val_det_btn1"
-        Me.subeme_chi_edu_mid_val_det_btn1.Size = New System.Drawing.Size(40, 21)
-        Me.subeme_chi_edu_mid_val_det_btn1.TabIndex = 7
-        Me.subeme_chi_edu_mid_val_det_btn1.Text = "詳細"
-        Me.subeme_chi_edu_mid_val_det_btn1.UseVisualStyleBackColor = True
-        '
-        'subeme_chi_edu_mid_val_label1
-        '
-        Me.subeme_chi_edu_mid_val_label1.AutoSize = True
-        Me.subeme_chi_edu_mid_val_label1.Location = New System.Drawing.Point(290, 3)
-        Me.subeme_chi_edu_mid_val_label1.Name = "subeme_chi_edu_mid_val_label1"
-        Me.subeme_chi_edu_mid_val_label1.Size = New System.Drawing.Size(100, 12)
-        Me.subeme_chi_edu_mid_val_label1.TabIndex = 8
-        Me.subeme_chi_edu_mid_val_label1.Text = "中学校"
-        '
-        'subeme_chi_edu_ele_val_det_btn1
-        '
-        Me.subeme_chi_edu_ele_val_det_btn1.Location = New System.Drawing.Point(240, 18)
-        Me.subeme_chi_edu_ele_val_det_btn1.Name = "subeme_chi_edu_ele_val_det_btn1"
-        Me.subeme_chi_edu_ele_val_det_btn1.Size = New System.Drawing.Size(40, 21)
-        Me.subeme_chi_edu_ele_val_det_btn1.TabIndex = 9
-        Me.subeme_chi_edu_ele_val_det_btn1.Text = "詳細"
-        Me.subeme_chi_edu_ele_val_det_btn1.UseVisualStyleBackColor = True
-        '
-        'subeme_chi_edu_ele_val_label1
-        '
-        Me.subeme_chi_edu_ele_val_label1.AutoSize = True
-        Me.subeme_chi_edu_ele_val_label1.Location = New System.Drawing.Point(180, 3)
-        Me.subeme_chi_edu_ele_val_label1.Name = "subeme_chi_edu_ele_val_label1"
-        Me.subeme_chi_edu_ele_val_label1.Size = New System.Drawing.Size(100, 12)
-        Me.subeme_chi_edu_ele_val_label1.TabIndex = 10
-        Me.subeme_chi_edu_ele_val_label1.Text = "小学校"
-        '
-        'subeme_chi_edu_kind_val_det_btn1
-        '
-        Me.subeme_chi_edu_kind_val_det_btn1.Location = New System.Drawing.Point(130, 18)
-        Me.subeme_chi_edu_kind_val_det_btn1.Name = "subeme_chi_edu_kind_val_det_btn1"
-        Me.subeme_chi_edu_kind_val_det_btn1.Size = New System.Drawing.Size(40, 21)
-        Me.subeme_chi_edu_kind_val_det_btn1.TabIndex = 11
-        Me.subeme_chi_edu_kind_val_det_btn1.Text = "詳細"
-        Me.subeme_chi_edu_kind_val_det_btn1.UseVisualStyleBackColor = True
-        '
-        'subeme_chi_edu_kind_val_label1
-        '
-        Me.subeme_chi_edu_kind_val_label1.AutoSize = True
-        Me.subeme_chi_edu_kind_val_label1.Location = New System.Drawing.Point(70, 3)
-        Me.subeme_chi_edu_kind_val_label1.Name = "subeme_chi_edu_kind_val_label1"
-        Me.subeme_chi_edu_kind_val_label1.Size = New System.Drawing.Size(100, 12)
-        Me.subeme_chi_edu_kind_val_label1.TabIndex = 12
-        Me.subeme_chi_edu_kind_val_label1.Text = "幼稚園"
-        '
-        'subeme_chi_edu_school_val_label1
-        '
-        Me.subeme_chi_edu_school_val_label1.AutoSize = True
-        Me.subeme_chi_edu_school_val_label1.Location = New System.Drawing.Point(5, 24)
-        Me.subeme_chi_edu_school_val_label1.Name = "subeme_chi_edu_school_val_label1"
-        Me.subeme_chi_edu_school_val_label1.Size = New System.Drawing.Size(60, 12)
-        Me.subeme_chi_edu_school_val_label1.TabIndex = 13
-        Me.subeme_chi_edu_school_val_label1.Text = "教育費"
-        '
-        'subeme_chi_edu_all_val_label1
-        '
-        Me.subeme_chi_edu_all_val_label1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_1BindingSource, "all_val", True))
-        Me.subeme_chi_edu_all_val_label1.Location = New System.Drawing.Point(3, 17)
-        Me.subeme_chi_edu_all_val_label1.Name = "subeme_chi_edu_all_val_label1"
-        Me.subeme_chi_edu_all_val_label1.Size = New System.Drawing.Size(80, 12)
-        Me.subeme_chi_edu_all_val_label1.TabIndex = 14
-        '
-        'subeme_chi_edu_high_school_val1
-        '
-        Me.subeme_chi_edu_high_school_val1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_1BindingSource, "high_school_val", True))
-        Me.subeme_chi_edu_high_school_val1.Location = New System.Drawing.Point(400, 19)
-        Me.subeme_chi_edu_high_school_val1.Name = "subeme_chi_edu_high_school_val1"
-        Me.subeme_chi_edu_high_school_val1.Size = New System.Drawing.Size(58, 19)
-        Me.subeme_chi_edu_high_school_val1.TabIndex = 15
-        '
-        'subeme_chi_edu_mid_school_val1
-        '
-        Me.subeme_chi_edu_mid_school_val1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_1BindingSource, "mid_school_val", True))
-        Me.subeme_chi_edu_mid_school_val1.Location = New System.Drawing.Point(290, 19)
-        Me.subeme_chi_edu_mid_school_val1.Name = "subeme_chi_edu_mid_school_val1"
-        Me.subeme_chi_edu_mid_school_val1.Size = New System.Drawing.Size(58, 19)
-        Me.subeme_chi_edu_mid_school_val1.TabIndex = 16
-        '
-        'subeme_chi_edu_college_school_val1
-        '
-        Me.subeme_chi_edu_college_school_val1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_1BindingSource, "univ_school_val", True))
-        Me.subeme_chi_edu_college_school_val1.Location = New System.Drawing.Point(510, 19)
-        Me.subeme_chi_edu_college_school_val1.Name = "subeme_chi_edu_college_school_val1"
-        Me.subeme_chi_edu_college_school_val1.Size = New System.Drawing.Size(58, 19)
-        Me.subeme_chi_edu_college_school_val1.TabIndex = 17
-        '
-        'subeme_chi_edu_school_type_panel1
-        '
-        Me.subeme_chi_edu_school_type_panel1.Controls.Add(Me.subeme_chi_edu_area_mno1)
-        Me.subeme_chi_edu_school_type_panel1.Controls.Add(Me.subeme_chi_edu_area_label1)
-        Me.subeme_chi_edu_school_type_panel1.Controls.Add(Me.subeme_chi_edu_study_mno1)
-        Me.subeme_chi_edu_school_type_panel1.Controls.Add(Me.subeme_chi_edu_colleges_label1)
-        Me.subeme_chi_edu_school_type_panel1.Controls.Add(Me.subeme_chi_edu_college_mno1)
-        Me.subeme_chi_edu_school_type_panel1.Controls.Add(Me.subeme_chi_edu_high_school_mno1)
-        Me.subeme_chi_edu_school_type_panel1.Controls.Add(Me.subeme_chi_edu_mid_school_mno1)
-        Me.subeme_chi_edu_school_type_panel1.Controls.Add(Me.subeme_chi_edu_ele_school_mno1)
-        Me.subeme_chi_edu_school_type_panel1.Controls.Add(Me.subeme_chi_edu_kind_school_mno1)
-        Me.subeme_chi_edu_school_type_panel1.Controls.Add(Me.subeme_chi_edu_school_type_label1)
-        Me.subeme_chi_edu_school_type_panel1.Controls.Add(Me.subeme_chi_edu_college_label1)
-        Me.subeme_chi_edu_school_type_panel1.Controls.Add(Me.subeme_chi_edu_high_school_label1)
-        Me.subeme_chi_edu_school_type_panel1.Controls.Add(Me.subeme_chi_edu_mid_school_label1)
-        Me.subeme_chi_edu_school_type_panel1.Controls.Add(Me.subeme_chi_edu_ele_school_label1)
-        Me.subeme_chi_edu_school_type_panel1.Controls.Add(Me.subeme_chi_edu_kind_school_label1)
-        Me.subeme_chi_edu_school_type_panel1.Location = New System.Drawing.Point(3, 26)
-        Me.subeme_chi_edu_school_type_panel1.Name = "subeme_chi_edu_school_type_panel1"
-        Me.subeme_chi_edu_school_type_panel1.Size = New System.Drawing.Size(941, 46)
-        Me.subeme_chi_edu_school_type_panel1.TabIndex = 10
-        '
-        'subeme_chi_edu_area_mno1
-        '
-        Me.subeme_chi_edu_area_mno1.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl2_1BindingSource, "area_mno", True))
-        Me.subeme_chi_edu_area_mno1.DataSource = Me.Areamst2BindingSource1
-        Me.subeme_chi_edu_area_mno1.DisplayMember = "area_name"
-        Me.subeme_chi_edu_area_mno1.FormattingEnabled = True
-        Me.subeme_chi_edu_area_mno1.Location = New System.Drawing.Point(730, 19)
-        Me.subeme_chi_edu_area_mno1.Name = "subeme_chi_edu_area_mno1"
-        Me.subeme_chi_edu_area_mno1.Size = New System.Drawing.Size(100, 20)
-        Me.subeme_chi_edu_area_mno1.TabIndex = 0
-        Me.subeme_chi_edu_area_mno1.ValueMember = "area_name"
-        '
-        'subeme_chi_edu_area_label1
-        '
-        Me.subeme_chi_edu_area_label1.AutoSize = True
-        Me.subeme_chi_edu_area_label1.Location = New System.Drawing.Point(730, 3)
-        Me.subeme_chi_edu_area_label1.Name = "subeme_chi_edu_area_label1"
-        Me.subeme_chi_edu_area_label1.Size = New System.Drawing.Size(100, 12)
-        Me.subeme_chi_edu_area_label1.TabIndex = 1
-        Me.subeme_chi_edu_area_label1.Text = "住まい"
-        '
-        'subeme_chi_edu_study_mno1
-        '
-        Me.subeme_chi_edu_study_mno1.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl2_1BindingSource, "study_mno", True))
-        Me.subeme_chi_edu_study_mno1.DataSource = Me.Studymst2BindingSource1
-        Me.subeme_chi_edu_study_mno1.DisplayMember = "study_name"
-        Me.subeme_chi_edu_study_mno1.FormattingEnabled = True
-        Me.subeme_chi_edu_study_mno1.Location = New System.Drawing.Point(620, 19)
-        Me.subeme_chi_edu_study_mno1.Name = "subeme_chi_edu_study_mno1"
-        Me.subeme_chi_edu_study_mno1.Size = New System.Drawing.Size(100, 20)
-        Me.subeme_chi_edu_study_mno1.TabIndex = 2
-        Me.subeme_chi_edu_study_mno1.ValueMember = "study_name"
-        '
-        'subeme_chi_edu_colleges_label1
-        '
-        Me.subeme_chi_edu_colleges_label1.AutoSize = True
-        Me.subeme_chi_edu_colleges_label1.Location = New System.Drawing.Point(620, 3)
-        Me.subeme_chi_edu_colleges_label1.Name = "subeme_chi_edu_colleges_label1"
-        Me.subeme_chi_edu_colleges_label1.Size = New System.Drawing.Size(100, 12)
-        Me.subeme_chi_edu_colleges_label1.TabIndex = 3
-        Me.subeme_chi_edu_colleges_label1.Text = "学部"
-        '
-        'subeme_chi_edu_college_mno1
-        '
-        Me.subeme_chi_edu_college_mno1.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl2_1BindingSource, "collenge_mno", True))
-        Me.subeme_chi_edu_college_mno1.DataSource = Me.Collengemst2BindingSource1
-        Me.subeme_chi_edu_college_mno1.DisplayMember = "collenge_name"
-        Me.subeme_chi_edu_college_mno1.FormattingEnabled = True
-        Me.subeme_chi_edu_college_mno1.Location = New System.Drawing.Point(510, 19)
-        Me.subeme_chi_edu_college_mno1.Name = "subeme_chi_edu_college_mno1"
-        Me.subeme_chi_edu_college_mno1.Size = New System.Drawing.Size(100, 20)
-        Me.subeme_chi_edu_college_mno1.TabIndex = 4
-        Me.subeme_chi_edu_college_mno1.ValueMember = "collenge_name"
-        '
-        'subeme_chi_edu_high_school_mno1
-        '
-        Me.subeme_chi_edu_high_school_mno1.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl2_1BindingSource, "high_school_mno", True))
-        Me.subeme_chi_edu_high_school_mno1.DataSource = Me.SchoolmstseBindingSource
-        Me.subeme_chi_edu_high_school_mno1.DisplayMember = "school_name"
-        Me.subeme_chi_edu_high_school_mno1.FormattingEnabled = True
-        Me.subeme_chi_edu_high_school_mno1.Location = New System.Drawing.Point(400, 19)
-        Me.subeme_chi_edu_high_school_mno1.Name = "subeme_chi_edu_high_school_mno1"
-        Me.subeme_chi_edu_high_school_mno1.Size = New System.Drawing.Size(100, 20)
-        Me.subeme_chi_edu_high_school_mno1.TabIndex = 5
-        Me.subeme_chi_edu_high_school_mno1.ValueMember = "school_name"
-        '
-        'subeme_chi_edu_mid_school_mno1
-        '
-        Me.subeme_chi_edu_mid_school_mno1.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl2_1BindingSource, "mid_school_mno", True))
-        Me.subeme_chi_edu_mid_school_mno1.DataSource = Me.Schoolmstse1BindingSource1
-        Me.subeme_chi_edu_mid_school_mno1.DisplayMember = "school_name"
-        Me.subeme_chi_edu_mid_school_mno1.FormattingEnabled = True
-        Me.subeme_chi_edu_mid_school_mno1.Location = New System.Drawing.Point(290, 19)
-        Me.subeme_chi_edu_mid_school_mno1.Name = "subeme_chi_edu_mid_school_mno1"
-        Me.subeme_chi_edu_mid_school_mno1.Size = New System.Drawing.Size(100, 20)
-        Me.subeme_chi_edu_mid_school_mno1.TabIndex = 6
-        Me.subeme_chi_edu_mid_school_mno1.ValueMember = "school_name"
-        '
-        'subeme_chi_edu_ele_school_mno1
-        '
-        Me.subeme_chi_edu_ele_school_mno1.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl2_1BindingSource, "ele_school_mno", True))
-        Me.subeme_chi_edu_ele_school_mno1.DataSource = Me.Schoolmstse2BindingSource1
-        Me.subeme_chi_edu_ele_school_mno1.DisplayMember = "school_name"
-        Me.subeme_chi_edu_ele_school_mno1.FormattingEnabled = True
-        Me.subeme_chi_edu_ele_school_mno1.Location = New System.Drawing.Point(180, 19)
-        Me.subeme_chi_edu_ele_school_mno1.Name = "subeme_chi_edu_ele_school_mno1"
-        Me.subeme_chi_edu_ele_school_mno1.Size = New System.Drawing.Size(100, 20)
-        Me.subeme_chi_edu_ele_school_mno1.TabIndex = 7
-        Me.subeme_chi_edu_ele_school_mno1.ValueMember = "school_name"
-        '
-        'subeme_chi_edu_kind_school_mno1
-        '
-        Me.subeme_chi_edu_kind_school_mno1.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl2_1BindingSource, "kind_school_mno", True))
-        Me.subeme_chi_edu_kind_school_mno1.DataSource = Me.Schoolmstse3BindingSource1
-        Me.subeme_chi_edu_kind_school_mno1.DisplayMember = "school_name"
-        Me.subeme_chi_edu_kind_school_mno1.FormattingEnabled = True
-        Me.subeme_chi_edu_kind_school_mno1.Location = New System.Drawing.Point(70, 19)
-        Me.subeme_chi_edu_kind_school_mno1.Name = "subeme_chi_edu_kind_school_mno1"
-        Me.subeme_chi_edu_kind_school_mno1.Size = New System.Drawing.Size(100, 20)
-        Me.subeme_chi_edu_kind_school_mno1.TabIndex = 8
-        Me.subeme_chi_edu_kind_school_mno1.ValueMember = "school_name"
-        '
-        'subeme_chi_edu_school_type_label1
-        '
-        Me.subeme_chi_edu_school_type_label1.AutoSize = True
-        Me.subeme_chi_edu_school_type_label1.Location = New System.Drawing.Point(5, 24)
-        Me.subeme_chi_edu_school_type_label1.Name = "subeme_chi_edu_school_type_label1"
-        Me.subeme_chi_edu_school_type_label1.Size = New System.Drawing.Size(60, 12)
-        Me.subeme_chi_edu_school_type_label1.TabIndex = 9
-        Me.subeme_chi_edu_school_type_label1.Text = "学校種別"
-        '
-        'subeme_chi_edu_college_label1
-        '
-        Me.subeme_chi_edu_college_label1.AutoSize = True
-        Me.subeme_chi_edu_college_label1.Location = New System.Drawing.Point(510, 3)
-        Me.subeme_chi_edu_college_label1.Name = "subeme_chi_edu_college_label1"
-        Me.subeme_chi_edu_college_label1.Size = New System.Drawing.Size(100, 12)
-        Me.subeme_chi_edu_college_label1.TabIndex = 10
-        Me.subeme_chi_edu_college_label1.Text = "大学"
-        '
-        'subeme_chi_edu_high_school_label1
-        '
-        Me.subeme_chi_edu_high_school_label1.AutoSize = True
-        Me.subeme_chi_edu_high_school_label1.Location = New System.Drawing.Point(400, 3)
-        Me.subeme_chi_edu_high_school_label1.Name = "subeme_chi_edu_high_school_label1"
-        Me.subeme_chi_edu_high_school_label1.Size = New System.Drawing.Size(100, 12)
-        Me.subeme_chi_edu_high_school_label1.TabIndex = 11
-        Me.subeme_chi_edu_high_school_label1.Text = "高校"
-        '
-        'subeme_chi_edu_mid_school_label1
-        '
-        Me.subeme_chi_edu_mid_school_label1.AutoSize = True
-        Me.subeme_chi_edu_mid_school_label1.Location = New System.Drawing.Point(290, 3)
-        Me.subeme_chi_edu_mid_school_label1.Name = "subeme_chi_edu_mid_school_label1"
-        Me.subeme_chi_edu_mid_school_label1.Size = New System.Drawing.Size(100, 12)
-        Me.subeme_chi_edu_mid_school_label1.TabIndex = 12
-        Me.subeme_chi_edu_mid_school_label1.Text = "中学校"
-        '
-        'subeme_chi_edu_ele_school_label1
-        '
-        Me.subeme_chi_edu_ele_school_label1.AutoSize = True
-        Me.subeme_chi_edu_ele_school_label1.Location = New System.Drawing.Point(180, 3)
-        Me.subeme_chi_edu_ele_school_label1.Name = "subeme_chi_edu_ele_school_label1"
-        Me.subeme_chi_edu_ele_school_label1.Size = New System.Drawing.Size(100, 12)
-        Me.subeme_chi_edu_ele_school_label1.TabIndex = 13
-        Me.subeme_chi_edu_ele_school_label1.Text = "小学校"
-        '
-        'subeme_chi_edu_kind_school_label1
-        '
-        Me.subeme_chi_edu_kind_school_label1.AutoSize = True
-        Me.subeme_chi_edu_kind_school_label1.Location = New System.Drawing.Point(70, 3)
-        Me.subeme_chi_edu_kind_school_label1.Name = "subeme_chi_edu_kind_school_label1"
-        Me.subeme_chi_edu_kind_school_label1.Size = New System.Drawing.Size(100, 12)
-        Me.subeme_chi_edu_kind_school_label1.TabIndex = 14
-        Me.subeme_chi_edu_kind_school_label1.Text = "幼稚園"
-        '
-        'subeme_chi_edu_all_val_panel1
-        '
-        Me.subeme_chi_edu_all_val_panel1.Controls.Add(Me.subeme_chi_edu_all_vals_label1)
-        Me.subeme_chi_edu_all_val_panel1.Controls.Add(Me.subeme_chi_edu_all_upval_label1)
-        Me.subeme_chi_edu_all_val_panel1.Location = New System.Drawing.Point(851, 74)
-        Me.subeme_chi_edu_all_val_panel1.Name = "subeme_chi_edu_all_val_panel1"
-        Me.subeme_chi_edu_all_val_panel1.Size = New System.Drawing.Size(91, 46)
-        Me.subeme_chi_edu_all_val_panel1.TabIndex = 11
-        '
-        'subeme_chi_edu_all_vals_label1
-        '
-        Me.subeme_chi_edu_all_vals_label1.AutoSize = True
-        Me.subeme_chi_edu_all_vals_label1.Location = New System.Drawing.Point(3, 3)
-        Me.subeme_chi_edu_all_vals_label1.Name = "subeme_chi_edu_all_vals_label1"
-        Me.subeme_chi_edu_all_vals_label1.Size = New System.Drawing.Size(60, 12)
-        Me.subeme_chi_edu_all_vals_label1.TabIndex = 0
-        Me.subeme_chi_edu_all_vals_label1.Text = "合計金額"
-        '
-        'subeme_chi_edu_all_upval_label1
-        '
-        Me.subeme_chi_edu_all_upval_label1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_1BindingSource, "upall_val", True))
-        Me.subeme_chi_edu_all_upval_label1.Location = New System.Drawing.Point(3, 30)
-        Me.subeme_chi_edu_all_upval_label1.Name = "subeme_chi_edu_all_upval_label1"
-        Me.subeme_chi_edu_all_upval_label1.Size = New System.Drawing.Size(80, 12)
-        Me.subeme_chi_edu_all_upval_label1.TabIndex = 1
+        Me.subeme_chi_edu_all_upval_label2.TabIndex = 2
+        '
+        'subeme_chi_edu3
+        '
+        Me.subeme_chi_edu3.Controls.Add(Me.subeme_chi_edu_grade_label3)
+        Me.subeme_chi_edu3.Controls.Add(Me.subeme_chi_edu_year_label3)
+        Me.subeme_chi_edu3.Controls.Add(Me.subeme_chi_edu_year_text3)
+        Me.subeme_chi_edu3.Controls.Add(Me.subeme_chi_edu_status_label3)
+        Me.subeme_chi_edu3.Controls.Add(Me.subeme_chi_edu_status_combo3)
+        Me.subeme_chi_edu3.Controls.Add(Me.subeme_chi_edu_fs_age_label3)
+        Me.subeme_chi_edu3.Controls.Add(Me.subeme_chi_edu_age_label3)
+        Me.subeme_chi_edu3.Controls.Add(Me.subeme_chi_edu_fsno_label3)
+        Me.subeme_chi_edu3.Controls.Add(Me.subeme_chi_edu_fsno_text3)
+        Me.subeme_chi_edu3.Controls.Add(Me.subeme_chi_edu_school_val_panel3)
+        Me.subeme_chi_edu3.Controls.Add(Me.subeme_chi_edu_school_type_panel3)
+        Me.subeme_chi_edu3.Controls.Add(Me.subeme_chi_edu_all_val_panel3)
+        Me.subeme_chi_edu3.Dock = System.Windows.Forms.DockStyle.Top
+        Me.subeme_chi_edu3.Location = New System.Drawing.Point(6, 294)
+        Me.subeme_chi_edu3.Name = "subeme_chi_edu3"
+        Me.subeme_chi_edu3.Size = New System.Drawing.Size(951, 124)
+        Me.subeme_chi_edu3.TabIndex = 4
+        '
+        'subeme_chi_edu_grade_label3
+        '
+        Me.subeme_chi_edu_grade_label3.AutoSize = True
+        Me.subeme_chi_edu_grade_label3.Location = New System.Drawing.Point(413, 8)
+        Me.subeme_chi_edu_grade_label3.Name = "subeme_chi_edu_grade_label3"
+        Me.subeme_chi_edu_grade_label3.Size = New System.Drawing.Size(30, 12)
+        Me.subeme_chi_edu_grade_label3.TabIndex = 0
+        Me.subeme_chi_edu_grade_label3.Text = "年生"
+        '
+        'subeme_chi_edu_year_label3
+        '
+        Me.subeme_chi_edu_year_label3.AutoSize = True
+        Me.subeme_chi_edu_year_label3.Location = New System.Drawing.Point(351, 8)
+        Me.subeme_chi_edu_year_label3.Name = "subeme_chi_edu_year_label3"
+        Me.subeme_chi_edu_year_label3.Size = New System.Drawing.Size(30, 12)
+        Me.subeme_chi_edu_year_label3.TabIndex = 1
+        Me.subeme_chi_edu_year_label3.Text = "学年"
+        '
+        'subeme_chi_edu_year_text3
+        '
+        Me.subeme_chi_edu_year_text3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_3BindingSource, "sch_status_grade", True))
+        Me.subeme_chi_edu_year_text3.Location = New System.Drawing.Point(387, 8)
+        Me.subeme_chi_edu_year_text3.Name = "subeme_chi_edu_year_text3"
+        Me.subeme_chi_edu_year_text3.Size = New System.Drawing.Size(20, 12)
+        Me.subeme_chi_edu_year_text3.TabIndex = 2
+        '
+        'subeme_chi_edu_status_label3
+        '
+        Me.subeme_chi_edu_status_label3.AutoSize = True
+        Me.subeme_chi_edu_status_label3.Location = New System.Drawing.Point(229, 8)
+        Me.subeme_chi_edu_status_label3.Name = "subeme_chi_edu_status_label3"
+        Me.subeme_chi_edu_status_label3.Size = New System.Drawing.Size(50, 12)
+        Me.subeme_chi_edu_status_label3.TabIndex = 3
+        Me.subeme_chi_edu_status_label3.Text = "就学状況"
+        '
+        'subeme_chi_edu_status_combo3
+        '
+        Me.subeme_chi_edu_status_combo3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_3BindingSource, "sch_status_mno", True))
+        Me.subeme_chi_edu_status_combo3.Location = New System.Drawing.Point(285, 8)
+        Me.subeme_chi_edu_status_combo3.Name = "subeme_chi_edu_status_combo3"
+        Me.subeme_chi_edu_status_combo3.Size = New System.Drawing.Size(60, 12)
+        Me.subeme_chi_edu_status_combo3.TabIndex = 4
+        '
+        'subeme_chi_edu_fs_age_label3
+        '
+        Me.subeme_chi_edu_fs_age_label3.AutoSize = True
+        Me.subeme_chi_edu_fs_age_label3.Location = New System.Drawing.Point(183, 8)
+        Me.subeme_chi_edu_fs_age_label3.Name = "subeme_chi_edu_fs_age_label3"
+        Me.subeme_chi_edu_fs_age_label3.Size = New System.Drawing.Size(40, 12)
+        Me.subeme_chi_edu_fs_age_label3.TabIndex = 5
+        '
+        'subeme_chi_edu_age_label3
+        '
+        Me.subeme_chi_edu_age_label3.AutoSize = True
+        Me.subeme_chi_edu_age_label3.Location = New System.Drawing.Point(147, 8)
+        Me.subeme_chi_edu_age_label3.Name = "subeme_chi_edu_age_label3"
+        Me.subeme_chi_edu_age_label3.Size = New System.Drawing.Size(30, 12)
+        Me.subeme_chi_edu_age_label3.TabIndex = 6
+        Me.subeme_chi_edu_age_label3.Text = "年齢"
+        '
+        'subeme_chi_edu_fsno_label3
+        '
+        Me.subeme_chi_edu_fsno_label3.AutoSize = True
+        Me.subeme_chi_edu_fsno_label3.Location = New System.Drawing.Point(5, 8)
+        Me.subeme_chi_edu_fsno_label3.Name = "subeme_chi_edu_fsno_label3"
+        Me.subeme_chi_edu_fsno_label3.Size = New System.Drawing.Size(40, 12)
+        Me.subeme_chi_edu_fsno_label3.TabIndex = 7
+        Me.subeme_chi_edu_fsno_label3.Text = "お子様"
+        '
+        'subeme_chi_edu_fsno_text3
+        '
+        Me.subeme_chi_edu_fsno_text3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_3BindingSource, "child_edu_fs_no", True))
+        Me.subeme_chi_edu_fsno_text3.Location = New System.Drawing.Point(51, 8)
+        Me.subeme_chi_edu_fsno_text3.Name = "subeme_chi_edu_fsno_text3"
+        Me.subeme_chi_edu_fsno_text3.Size = New System.Drawing.Size(90, 12)
+        Me.subeme_chi_edu_fsno_text3.TabIndex = 8
+        '
+        'subeme_chi_edu_school_val_panel3
+        '
+        Me.subeme_chi_edu_school_val_panel3.Controls.Add(Me.subeme_chi_edu_kind_school_val3)
+        Me.subeme_chi_edu_school_val_panel3.Controls.Add(Me.subeme_chi_edu_colleges_val_label3)
+        Me.subeme_chi_edu_school_val_panel3.Controls.Add(Me.subeme_chi_edu_college_val_det_btn3)
+        Me.subeme_chi_edu_school_val_panel3.Controls.Add(Me.subeme_chi_edu_college_val_label3)
+        Me.subeme_chi_edu_school_val_panel3.Controls.Add(Me.subeme_chi_edu_high_val_det_btn3)
+        Me.subeme_chi_edu_school_val_panel3.Controls.Add(Me.subeme_chi_edu_high_val_label3)
+        Me.subeme_chi_edu_school_val_panel3.Controls.Add(Me.subeme_chi_edu_mid_val_det_btn3)
+        Me.subeme_chi_edu_school_val_panel3.Controls.Add(Me.subeme_chi_edu_mid_val_label3)
+        Me.subeme_chi_edu_school_val_panel3.Controls.Add(Me.subeme_chi_edu_ele_val_det_btn3)
+        Me.subeme_chi_edu_school_val_panel3.Controls.Add(Me.subeme_chi_edu_ele_val_label3)
+        Me.subeme_chi_edu_school_val_panel3.Controls.Add(Me.subeme_chi_edu_kind_val_det_btn3)
+        Me.subeme_chi_edu_school_val_panel3.Controls.Add(Me.subeme_chi_edu_kind_val_label3)
+        Me.subeme_chi_edu_school_val_panel3.Controls.Add(Me.subeme_chi_edu_school_val_label3)
+        Me.subeme_chi_edu_school_val_panel3.Controls.Add(Me.subeme_chi_edu_ele_school_val3)
+        Me.subeme_chi_edu_school_val_panel3.Controls.Add(Me.subeme_chi_edu_mid_school_val3)
+        Me.subeme_chi_edu_school_val_panel3.Controls.Add(Me.subeme_chi_edu_high_school_val3)
+        Me.subeme_chi_edu_school_val_panel3.Controls.Add(Me.subeme_chi_edu_college_school_val3)
+        Me.subeme_chi_edu_school_val_panel3.Controls.Add(Me.subeme_chi_edu_school_test_val_btn3)
+        Me.subeme_chi_edu_school_val_panel3.Location = New System.Drawing.Point(3, 74)
+        Me.subeme_chi_edu_school_val_panel3.Name = "subeme_chi_edu_school_val_panel3"
+        Me.subeme_chi_edu_school_val_panel3.Size = New System.Drawing.Size(845, 46)
+        Me.subeme_chi_edu_school_val_panel3.TabIndex = 9
+        '
+        'subeme_chi_edu_kind_school_val3
+        '
+        Me.subeme_chi_edu_kind_school_val3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_3BindingSource, "kind_school_val", True))
+        Me.subeme_chi_edu_kind_school_val3.Location = New System.Drawing.Point(70, 19)
+        Me.subeme_chi_edu_kind_school_val3.Name = "subeme_chi_edu_kind_school_val3"
+        Me.subeme_chi_edu_kind_school_val3.Size = New System.Drawing.Size(58, 19)
+        Me.subeme_chi_edu_kind_school_val3.TabIndex = 0
+        '
+        'subeme_chi_edu_colleges_val_label3
+        '
+        Me.subeme_chi_edu_colleges_val_label3.AutoSize = True
+        Me.subeme_chi_edu_colleges_val_label3.Location = New System.Drawing.Point(620, 3)
+        Me.subeme_chi_edu_colleges_val_label3.Name = "subeme_chi_edu_colleges_val_label3"
+        Me.subeme_chi_edu_colleges_val_label3.Size = New System.Drawing.Size(100, 12)
+        Me.subeme_chi_edu_colleges_val_label3.TabIndex = 1
+        Me.subeme_chi_edu_colleges_val_label3.Text = "大学等"
+        '
+        'subeme_chi_edu_college_val_det_btn3
+        '
+        Me.subeme_chi_edu_college_val_det_btn3.Location = New System.Drawing.Point(570, 18)
+        Me.subeme_chi_edu_college_val_det_btn3.Name = "subeme_chi_edu_college_val_det_btn3"
+        Me.subeme_chi_edu_college_val_det_btn3.Size = New System.Drawing.Size(40, 21)
+        Me.subeme_chi_edu_college_val_det_btn3.TabIndex = 2
+        Me.subeme_chi_edu_college_val_det_btn3.Text = "詳細"
+        Me.subeme_chi_edu_college_val_det_btn3.UseVisualStyleBackColor = True
+        '
+        'subeme_chi_edu_college_val_label3
+        '
+        Me.subeme_chi_edu_college_val_label3.AutoSize = True
+        Me.subeme_chi_edu_college_val_label3.Location = New System.Drawing.Point(510, 3)
+        Me.subeme_chi_edu_college_val_label3.Name = "subeme_chi_edu_college_val_label3"
+        Me.subeme_chi_edu_college_val_label3.Size = New System.Drawing.Size(100, 12)
+        Me.subeme_chi_edu_college_val_label3.TabIndex = 3
+        Me.subeme_chi_edu_college_val_label3.Text = "大学"
+        '
+        'subeme_chi_edu_high_val_det_btn3
+        '
+        Me.subeme_chi_edu_high_val_det_btn3.Location = New System.Drawing.Point(460, 18)
+        Me.subeme_chi_edu_high_val_det_btn3.Name = "subeme_chi_edu_high_val_det_btn3"
+        Me.subeme_chi_edu_high_val_det_btn3.Size = New System.Drawing.Size(40, 21)
+        Me.subeme_chi_edu_high_val_det_btn3.TabIndex = 4
+        Me.subeme_chi_edu_high_val_det_btn3.Text = "詳細"
+        Me.subeme_chi_edu_high_val_det_btn3.UseVisualStyleBackColor = True
+        '
+        'subeme_chi_edu_high_val_label3
+        '
+        Me.subeme_chi_edu_high_val_label3.AutoSize = True
+        Me.subeme_chi_edu_high_val_label3.Location = New System.Drawing.Point(400, 3)
+        Me.subeme_chi_edu_high_val_label3.Name = "subeme_chi_edu_high_val_label3"
+        Me.subeme_chi_edu_high_val_label3.Size = New System.Drawing.Size(100, 12)
+        Me.subeme_chi_edu_high_val_label3.TabIndex = 5
+        Me.subeme_chi_edu_high_val_label3.Text = "高校"
+        '
+        'subeme_chi_edu_mid_val_det_btn3
+        '
+        Me.subeme_chi_edu_mid_val_det_btn3.Location = New System.Drawing.Point(350, 18)
+        Me.subeme_chi_edu_mid_val_det_btn3.Name = "subeme_chi_edu_mid_val_det_btn3"
+        Me.subeme_chi_edu_mid_val_det_btn3.Size = New System.Drawing.Size(40, 21)
+        Me.subeme_chi_edu_mid_val_det_btn3.TabIndex = 6
+        Me.subeme_chi_edu_mid_val_det_btn3.Text = "詳細"
+        Me.subeme_chi_edu_mid_val_det_btn3.UseVisualStyleBackColor = True
+        '
+        'subeme_chi_edu_mid_val_label3
+        '
+        Me.subeme_chi_edu_mid_val_label3.AutoSize = True
+        Me.subeme_chi_edu_mid_val_label3.Location = New System.Drawing.Point(290, 3)
+        Me.subeme_chi_edu_mid_val_label3.Name = "subeme_chi_edu_mid_val_label3"
+        Me.subeme_chi_edu_mid_val_label3.Size = New System.Drawing.Size(100, 12)
+        Me.subeme_chi_edu_mid_val_label3.TabIndex = 7
+        Me.subeme_chi_edu_mid_val_label3.Text = "中学校"
+        '
+        'subeme_chi_edu_ele_val_det_btn3
+        '
+        Me.subeme_chi_edu_ele_val_det_btn3.Location = New System.Drawing.Point(240, 18)
+        Me.subeme_chi_edu_ele_val_det_btn3.Name = "subeme_chi_edu_ele_val_det_btn3"
+        Me.subeme_chi_edu_ele_val_det_btn3.Size = New System.Drawing.Size(40, 21)
+        Me.subeme_chi_edu_ele_val_det_btn3.TabIndex = 8
+        Me.subeme_chi_edu_ele_val_det_btn3.Text = "詳細"
+        Me.subeme_chi_edu_ele_val_det_btn3.UseVisualStyleBackColor = True
+        '
+        'subeme_chi_edu_ele_val_label3
+        '
+        Me.subeme_chi_edu_ele_val_label3.AutoSize = True
+        Me.subeme_chi_edu_ele_val_label3.Location = New System.Drawing.Point(180, 3)
+        Me.subeme_chi_edu_ele_val_label3.Name = "subeme_chi_edu_ele_val_label3"
+        Me.subeme_chi_edu_ele_val_label3.Size = New System.Drawing.Size(100, 12)
+        Me.subeme_chi_edu_ele_val_label3.TabIndex = 9
+        Me.subeme_chi_edu_ele_val_label3.Text = "小学校"
+        '
+        'subeme_chi_edu_kind_val_det_btn3
+        '
+        Me.subeme_chi_edu_kind_val_det_btn3.Location = New System.Drawing.Point(130, 18)
+        Me.subeme_chi_edu_kind_val_det_btn3.Name = "subeme_chi_edu_kind_val_det_btn3"
+        Me.subeme_chi_edu_kind_val_det_btn3.Size = New System.Drawing.Size(40, 21)
+        Me.subeme_chi_edu_kind_val_det_btn3.TabIndex = 10
+        Me.subeme_chi_edu_kind_val_det_btn3.Text = "詳細"
+        Me.subeme_chi_edu_kind_val_det_btn3.UseVisualStyleBackColor = True
+        '
+        'subeme_chi_edu_kind_val_label3
+        '
+        Me.subeme_chi_edu_kind_val_label3.AutoSize = True
+        Me.subeme_chi_edu_kind_val_label3.Location = New System.Drawing.Point(70, 3)
+        Me.subeme_chi_edu_kind_val_label3.Name = "subeme_chi_edu_kind_val_label3"
+        Me.subeme_chi_edu_kind_val_label3.Size = New System.Drawing.Size(100, 12)
+        Me.subeme_chi_edu_kind_val_label3.TabIndex = 11
+        Me.subeme_chi_edu_kind_val_label3.Text = "幼稚園"
+        '
+        'subeme_chi_edu_school_val_label3
+        '
+        Me.subeme_chi_edu_school_val_label3.AutoSize = True
+        Me.subeme_chi_edu_school_val_label3.Location = New System.Drawing.Point(5, 24)
+        Me.subeme_chi_edu_school_val_label3.Name = "subeme_chi_edu_school_val_label3"
+        Me.subeme_chi_edu_school_val_label3.Size = New System.Drawing.Size(60, 12)
+        Me.subeme_chi_edu_school_val_label3.TabIndex = 12
+        Me.subeme_chi_edu_school_val_label3.Text = "教育費"
+        '
+        'subeme_chi_edu_ele_school_val3
+        '
+        Me.subeme_chi_edu_ele_school_val3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_3BindingSource, "ele_school_val", True))
+        Me.subeme_chi_edu_ele_school_val3.Location = New System.Drawing.Point(180, 19)
+        Me.subeme_chi_edu_ele_school_val3.Name = "subeme_chi_edu_ele_school_val3"
+        Me.subeme_chi_edu_ele_school_val3.Size = New System.Drawing.Size(58, 19)
+        Me.subeme_chi_edu_ele_school_val3.TabIndex = 13
+        '
+        'subeme_chi_edu_mid_school_val3
+        '
+        Me.subeme_chi_edu_mid_school_val3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_3BindingSource, "mid_school_val", True))
+        Me.subeme_chi_edu_mid_school_val3.Location = New System.Drawing.Point(290, 19)
+        Me.subeme_chi_edu_mid_school_val3.Name = "subeme_chi_edu_mid_school_val3"
+        Me.subeme_chi_edu_mid_school_val3.Size = New System.Drawing.Size(58, 19)
+        Me.subeme_chi_edu_mid_school_val3.TabIndex = 14
+        '
+        'subeme_chi_edu_high_school_val3
+        '
+        Me.subeme_chi_edu_high_school_val3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_3BindingSource, "high_school_val", True))
+        Me.subeme_chi_edu_high_school_val3.Location = New System.Drawing.Point(400, 19)
+        Me.subeme_chi_edu_high_school_val3.Name = "subeme_chi_edu_high_school_val3"
+        Me.subeme_chi_edu_high_school_val3.Size = New System.Drawing.Size(58, 19)
+        Me.subeme_chi_edu_high_school_val3.TabIndex = 15
+        '
+        'subeme_chi_edu_college_school_val3
+        '
+        Me.subeme_chi_edu_college_school_val3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_3BindingSource, "univ_school_val", True))
+        Me.subeme_chi_edu_college_school_val3.Location = New System.Drawing.Point(510, 19)
+        Me.subeme_chi_edu_college_school_val3.Name = "subeme_chi_edu_college_school_val3"
+        Me.subeme_chi_edu_college_school_val3.Size = New System.Drawing.Size(58, 19)
+        Me.subeme_chi_edu_college_school_val3.TabIndex = 16
+        '
+        'subeme_chi_edu_school_test_val_btn3
+        '
+        Me.subeme_chi_edu_school_test_val_btn3.Location = New System.Drawing.Point(620, 17)
+        Me.subeme_chi_edu_school_test_val_btn3.Name = "subeme_chi_edu_school_test_val_btn3"
+        Me.subeme_chi_edu_school_test_val_btn3.Size = New System.Drawing.Size(100, 23)
+        Me.subeme_chi_edu_school_test_val_btn3.TabIndex = 17
+        Me.subeme_chi_edu_school_test_val_btn3.Text = "教育費参考資料"
+        Me.subeme_chi_edu_school_test_val_btn3.UseVisualStyleBackColor = True
+        '
+        'subeme_chi_edu_school_type_panel3
+        '
+        Me.subeme_chi_edu_school_type_panel3.Controls.Add(Me.subeme_chi_edu_area_mno3)
+        Me.subeme_chi_edu_school_type_panel3.Controls.Add(Me.subeme_chi_edu_area_label3)
+        Me.subeme_chi_edu_school_type_panel3.Controls.Add(Me.subeme_chi_edu_study_mno3)
+        Me.subeme_chi_edu_school_type_panel3.Controls.Add(Me.subeme_chi_edu_colleges_label3)
+        Me.subeme_chi_edu_school_type_panel3.Controls.Add(Me.subeme_chi_edu_college_mno3)
+        Me.subeme_chi_edu_school_type_panel3.Controls.Add(Me.subeme_chi_edu_high_school_mno3)
+        Me.subeme_chi_edu_school_type_panel3.Controls.Add(Me.subeme_chi_edu_mid_school_mno3)
+        Me.subeme_chi_edu_school_type_panel3.Controls.Add(Me.subeme_chi_edu_ele_school_mno3)
+        Me.subeme_chi_edu_school_type_panel3.Controls.Add(Me.subeme_chi_edu_kind_school_mno3)
+        Me.subeme_chi_edu_school_type_panel3.Controls.Add(Me.subeme_chi_edu_school_type_label3)
+        Me.subeme_chi_edu_school_type_panel3.Controls.Add(Me.subeme_chi_edu_college_label3)
+        Me.subeme_chi_edu_school_type_panel3.Controls.Add(Me.subeme_chi_edu_high_school_label3)
+        Me.subeme_chi_edu_school_type_panel3.Controls.Add(Me.subeme_chi_edu_mid_school_label3)
+        Me.subeme_chi_edu_school_type_panel3.Controls.Add(Me.subeme_chi_edu_ele_school_label3)
+        Me.subeme_chi_edu_school_type_panel3.Controls.Add(Me.subeme_chi_edu_kind_school_label3)
+        Me.subeme_chi_edu_school_type_panel3.Location = New System.Drawing.Point(3, 26)
+        Me.subeme_chi_edu_school_type_panel3.Name = "subeme_chi_edu_school_type_panel3"
+        Me.subeme_chi_edu_school_type_panel3.Size = New System.Drawing.Size(941, 46)
+        Me.subeme_chi_edu_school_type_panel3.TabIndex = 10
+        '
+        'subeme_chi_edu_area_mno3
+        '
+        Me.subeme_chi_edu_area_mno3.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl2_3BindingSource, "area_mno", True))
+        Me.subeme_chi_edu_area_mno3.DataSource = Me.Areamst22BindingSource
+        Me.subeme_chi_edu_area_mno3.DisplayMember = "area_name"
+        Me.subeme_chi_edu_area_mno3.FormattingEnabled = True
+        Me.subeme_chi_edu_area_mno3.Location = New System.Drawing.Point(730, 19)
+        Me.subeme_chi_edu_area_mno3.Name = "subeme_chi_edu_area_mno3"
+        Me.subeme_chi_edu_area_mno3.Size = New System.Drawing.Size(100, 20)
+        Me.subeme_chi_edu_area_mno3.TabIndex = 0
+        Me.subeme_chi_edu_area_mno3.ValueMember = "area_name"
+        '
+        'subeme_chi_edu_area_label3
+        '
+        Me.subeme_chi_edu_area_label3.AutoSize = True
+        Me.subeme_chi_edu_area_label3.Location = New System.Drawing.Point(730, 3)
+        Me.subeme_chi_edu_area_label3.Name = "subeme_chi_edu_area_label3"
+        Me.subeme_chi_edu_area_label3.Size = New System.Drawing.Size(100, 12)
+        Me.subeme_chi_edu_area_label3.TabIndex = 1
+        Me.subeme_chi_edu_area_label3.Text = "住まい"
+        '
+        'subeme_chi_edu_study_mno3
+        '
+        Me.subeme_chi_edu_study_mno3.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl2_3BindingSource, "study_mno", True))
+        Me.subeme_chi_edu_study_mno3.DataSource = Me.Studymst22BindingSource
+        Me.subeme_chi_edu_study_mno3.DisplayMember = "study_name"
+        Me.subeme_chi_edu_study_mno3.FormattingEnabled = True
+        Me.subeme_chi_edu_study_mno3.Location = New System.Drawing.Point(620, 19)
+        Me.subeme_chi_edu_study_mno3.Name = "subeme_chi_edu_study_mno3"
+        Me.subeme_chi_edu_study_mno3.Size = New System.Drawing.Size(100, 20)
+        Me.subeme_chi_edu_study_mno3.TabIndex = 2
+        Me.subeme_chi_edu_study_mno3.ValueMember = "study_name"
+        '
+        'subeme_chi_edu_colleges_label3
+        '
+        Me.subeme_chi_edu_colleges_label3.AutoSize = True
+        Me.subeme_chi_edu_colleges_label3.Location = New System.Drawing.Point(620, 3)
+        Me.subeme_chi_edu_colleges_label3.Name = "subeme_chi_edu_colleges_label3"
+        Me.subeme_chi_edu_colleges_label3.Size = New System.Drawing.Size(100, 12)
+        Me.subeme_chi_edu_colleges_label3.TabIndex = 3
+        Me.subeme_chi_edu_colleges_label3.Text = "学部"
+        '
+        'subeme_chi_edu_college_mno3
+        '
+        Me.subeme_chi_edu_college_mno3.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl2_3BindingSource, "collenge_mno", True))
+        Me.subeme_chi_edu_college_mno3.DataSource = Me.Collengemst22BindingSource
+        Me.subeme_chi_edu_college_mno3.DisplayMember = "collenge_name"
+        Me.subeme_chi_edu_college_mno3.FormattingEnabled = True
+        Me.subeme_chi_edu_college_mno3.Location = New System.Drawing.Point(510, 19)
+        Me.subeme_chi_edu_college_mno3.Name = "subeme_chi_edu_college_mno3"
+        Me.subeme_chi_edu_college_mno3.Size = New System.Drawing.Size(100, 20)
+        Me.subeme_chi_edu_college_mno3.TabIndex = 4
+        Me.subeme_chi_edu_college_mno3.ValueMember = "collenge_name"
+        '
+        'subeme_chi_edu_high_school_mno3
+        '
+        Me.subeme_chi_edu_high_school_mno3.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl2_3BindingSource, "high_school_mno", True))
+        Me.subeme_chi_edu_high_school_mno3.DataSource = Me.Schoolmstse2BindingSource
+        Me.subeme_chi_edu_high_school_mno3.DisplayMember = "school_name"
+        Me.subeme_chi_edu_high_school_mno3.FormattingEnabled = True
+        Me.subeme_chi_edu_high_school_mno3.Location = New System.Drawing.Point(400, 19)
+        Me.subeme_chi_edu_high_school_mno3.Name = "subeme_chi_edu_high_school_mno3"
+        Me.subeme_chi_edu_high_school_mno3.Size = New System.Drawing.Size(100, 20)
+        Me.subeme_chi_edu_high_school_mno3.TabIndex = 5
+        Me.subeme_chi_edu_high_school_mno3.ValueMember = "school_name"
+        '
+        'subeme_chi_edu_mid_school_mno3
+        '
+        Me.subeme_chi_edu_mid_school_mno3.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl2_3BindingSource, "mid_school_mno", True))
+        Me.subeme_chi_edu_mid_school_mno3.DataSource = Me.Schoolmstse21BindingSource
+        Me.subeme_chi_edu_mid_school_mno3.DisplayMember = "school_name"
+        Me.subeme_chi_edu_mid_school_mno3.FormattingEnabled = True
+        Me.subeme_chi_edu_mid_school_mno3.Location = New System.Drawing.Point(290, 19)
+        Me.subeme_chi_edu_mid_school_mno3.Name = "subeme_chi_edu_mid_school_mno3"
+        Me.subeme_chi_edu_mid_school_mno3.Size = New System.Drawing.Size(100, 20)
+        Me.subeme_chi_edu_mid_school_mno3.TabIndex = 6
+        Me.subeme_chi_edu_mid_school_mno3.ValueMember = "school_name"
+        '
+        'subeme_chi_edu_ele_school_mno3
+        '
+        Me.subeme_chi_edu_ele_school_mno3.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl2_3BindingSource, "ele_school_mno", True))
+        Me.subeme_chi_edu_ele_school_mno3.DataSource = Me.Schoolmstse22BindingSource
+        Me.subeme_chi_edu_ele_school_mno3.DisplayMember = "school_name"
+        Me.subeme_chi_edu_ele_school_mno3.FormattingEnabled = True
+        Me.subeme_chi_edu_ele_school_mno3.Location = New System.Drawing.Point(180, 19)
+        Me.subeme_chi_edu_ele_school_mno3.Name = "subeme_chi_edu_ele_school_mno3"
+        Me.subeme_chi_edu_ele_school_mno3.Size = New System.Drawing.Size(100, 20)
+        Me.subeme_chi_edu_ele_school_mno3.TabIndex = 7
+        Me.subeme_chi_edu_ele_school_mno3.ValueMember = "school_name"
+        '
+        'subeme_chi_edu_kind_school_mno3
+        '
+        Me.subeme_chi_edu_kind_school_mno3.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl2_3BindingSource, "kind_school_mno", True))
+        Me.subeme_chi_edu_kind_school_mno3.DataSource = Me.Schoolmstse23BindingSource
+        Me.subeme_chi_edu_kind_school_mno3.DisplayMember = "school_name"
+        Me.subeme_chi_edu_kind_school_mno3.FormattingEnabled = True
+        Me.subeme_chi_edu_kind_school_mno3.Location = New System.Drawing.Point(70, 19)
+        Me.subeme_chi_edu_kind_school_mno3.Name = "subeme_chi_edu_kind_school_mno3"
+        Me.subeme_chi_edu_kind_school_mno3.Size = New System.Drawing.Size(100, 20)
+        Me.subeme_chi_edu_kind_school_mno3.TabIndex = 8
+        Me.subeme_chi_edu_kind_school_mno3.ValueMember = "school_name"
+        '
+        'subeme_chi_edu_school_type_label3
+        '
+        Me.subeme_chi_edu_school_type_label3.AutoSize = True
+        Me.subeme_chi_edu_school_type_label3.Location = New System.Drawing.Point(5, 24)
+        Me.subeme_chi_edu_school_type_label3.Name = "subeme_chi_edu_school_type_label3"
+        Me.subeme_chi_edu_school_type_label3.Size = New System.Drawing.Size(60, 12)
+        Me.subeme_chi_edu_school_type_label3.TabIndex = 9
+        Me.subeme_chi_edu_school_type_label3.Text = "学校種別"
+        '
+        'subeme_chi_edu_college_label3
+        '
+        Me.subeme_chi_edu_college_label3.AutoSize = True
+        Me.subeme_chi_edu_college_label3.Location = New System.Drawing.Point(510, 3)
+        Me.subeme_chi_edu_college_label3.Name = "subeme_chi_edu_college_label3"
+        Me.subeme_chi_edu_college_label3.Size = New System.Drawing.Size(100, 12)
+        Me.subeme_chi_edu_college_label3.TabIndex = 10
+        Me.subeme_chi_edu_college_label3.Text = "大学"
+        '
+        'subeme_chi_edu_high_school_label3
+        '
+        Me.subeme_chi_edu_high_school_label3.AutoSize = True
+        Me.subeme_chi_edu_high_school_label3.Location = New System.Drawing.Point(400, 3)
+        Me.subeme_chi_edu_high_school_label3.Name = "subeme_chi_edu_high_school_label3"
+        Me.subeme_chi_edu_high_school_label3.Size = New System.Drawing.Size(100, 12)
+        Me.subeme_chi_edu_high_school_label3.TabIndex = 11
+        Me.subeme_chi_edu_high_school_label3.Text = "高校"
+        '
+        'subeme_chi_edu_mid_school_label3
+        '
+        Me.subeme_chi_edu_mid_school_label3.AutoSize = True
+        Me.subeme_chi_edu_mid_school_label3.Location = New System.Drawing.Point(290, 3)
+        Me.subeme_chi_edu_mid_school_label3.Name = "subeme_chi_edu_mid_school_label3"
+        Me.subeme_chi_edu_mid_school_label3.Size = New System.Drawing.Size(100, 12)
+        Me.subeme_chi_edu_mid_school_label3.TabIndex = 12
+        Me.subeme_chi_edu_mid_school_label3.Text = "中学校"
+        '
+        'subeme_chi_edu_ele_school_label3
+        '
+        Me.subeme_chi_edu_ele_school_label3.AutoSize = True
+        Me.subeme_chi_edu_ele_school_label3.Location = New System.Drawing.Point(180, 3)
+        Me.subeme_chi_edu_ele_school_label3.Name = "subeme_chi_edu_ele_school_label3"
+        Me.subeme_chi_edu_ele_school_label3.Size = New System.Drawing.Size(100, 12)
+        Me.subeme_chi_edu_ele_school_label3.TabIndex = 13
+        Me.subeme_chi_edu_ele_school_label3.Text = "小学校"
+        '
+        'subeme_chi_edu_kind_school_label3
+        '
+        Me.subeme_chi_edu_kind_school_label3.AutoSize = True
+        Me.subeme_chi_edu_kind_school_label3.Location = New System.Drawing.Point(70, 3)
+        Me.subeme_chi_edu_kind_school_label3.Name = "subeme_chi_edu_kind_school_label3"
+        Me.subeme_chi_edu_kind_school_label3.Size = New System.Drawing.Size(100, 12)
+        Me.subeme_chi_edu_kind_school_label3.TabIndex = 14
+        Me.subeme_chi_edu_kind_school_label3.Text = "幼稚園"
+        '
+        'subeme_chi_edu_all_val_panel3
+        '
+        Me.subeme_chi_edu_all_val_panel3.Controls.Add(Me.subeme_chi_edu_all_vals_label3)
+        Me.subeme_chi_edu_all_val_panel3.Controls.Add(Me.subeme_chi_edu_all_val_label3)
+        Me.subeme_chi_edu_all_val_panel3.Controls.Add(Me.subeme_chi_edu_all_upval_label3)
+        Me.subeme_chi_edu_all_val_panel3.Location = New System.Drawing.Point(851, 74)
+        Me.subeme_chi_edu_all_val_panel3.Name = "subeme_chi_edu_all_val_panel3"
+        Me.subeme_chi_edu_all_val_panel3.Size = New System.Drawing.Size(91, 46)
+        Me.subeme_chi_edu_all_val_panel3.TabIndex = 11
+        '
+        'subeme_chi_edu_all_vals_label3
+        '
+        Me.subeme_chi_edu_all_vals_label3.AutoSize = True
+        Me.subeme_chi_edu_all_vals_label3.Location = New System.Drawing.Point(3, 3)
+        Me.subeme_chi_edu_all_vals_label3.Name = "subeme_chi_edu_all_vals_label3"
+        Me.subeme_chi_edu_all_vals_label3.Size = New System.Drawing.Size(60, 12)
+        Me.subeme_chi_edu_all_vals_label3.TabIndex = 0
+        Me.subeme_chi_edu_all_vals_label3.Text = "合計金額"
+        '
+        'subeme_chi_edu_all_val_label3
+        '
+        Me.subeme_chi_edu_all_val_label3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_3BindingSource, "all_val", True))
+        Me.subeme_chi_edu_all_val_label3.Location = New System.Drawing.Point(3, 17)
+        Me.subeme_chi_edu_all_val_label3.Name = "subeme_chi_edu_all_val_label3"
+        Me.subeme_chi_edu_all_val_label3.Size = New System.Drawing.Size(80, 12)
+        Me.subeme_chi_edu_all_val_label3.TabIndex = 1
+        '
+        'subeme_chi_edu_all_upval_label3
+        '
+        Me.subeme_chi_edu_all_upval_label3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_3BindingSource, "upall_val", True))
+        Me.subeme_chi_edu_all_upval_label3.Location = New System.Drawing.Point(3, 30)
+        Me.subeme_chi_edu_all_upval_label3.Name = "subeme_chi_edu_all_upval_label3"
+        Me.subeme_chi_edu_all_upval_label3.Size = New System.Drawing.Size(80, 12)
+        Me.subeme_chi_edu_all_upval_label3.TabIndex = 2
+        '
+        'subeme_chi_edu4
+        '
+        Me.subeme_chi_edu4.Controls.Add(Me.subeme_chi_edu_grade_label4)
+        Me.subeme_chi_edu4.Controls.Add(Me.subeme_chi_edu_year_label4)
+        Me.subeme_chi_edu4.Controls.Add(Me.subeme_chi_edu_year_text4)
+        Me.subeme_chi_edu4.Controls.Add(Me.subeme_chi_edu_status_label4)
+        Me.subeme_chi_edu4.Controls.Add(Me.subeme_chi_edu_status_combo4)
+        Me.subeme_chi_edu4.Controls.Add(Me.subeme_chi_edu_fs_age_label4)
+        Me.subeme_chi_edu4.Controls.Add(Me.subeme_chi_edu_age_label4)
+        Me.subeme_chi_edu4.Controls.Add(Me.subeme_chi_edu_fsno_label4)
+        Me.subeme_chi_edu4.Controls.Add(Me.subeme_chi_edu_fsno_text4)
+        Me.subeme_chi_edu4.Controls.Add(Me.subeme_chi_edu_school_val_panel4)
+        Me.subeme_chi_edu4.Controls.Add(Me.subeme_chi_edu_school_type_panel4)
+        Me.subeme_chi_edu4.Controls.Add(Me.subeme_chi_edu_all_val_panel4)
+        Me.subeme_chi_edu4.Dock = System.Windows.Forms.DockStyle.Top
+        Me.subeme_chi_edu4.Location = New System.Drawing.Point(6, 422)
+        Me.subeme_chi_edu4.Name = "subeme_chi_edu4"
+        Me.subeme_chi_edu4.Size = New System.Drawing.Size(951, 124)
+        Me.subeme_chi_edu4.TabIndex = 5
+        '
+        'subeme_chi_edu_grade_label4
+        '
+        Me.subeme_chi_edu_grade_label4.AutoSize = True
+        Me.subeme_chi_edu_grade_label4.Location = New System.Drawing.Point(413, 8)
+        Me.subeme_chi_edu_grade_label4.Name = "subeme_chi_edu_grade_label4"
+        Me.subeme_chi_edu_grade_label4.Size = New System.Drawing.Size(30, 12)
+        Me.subeme_chi_edu_grade_label4.TabIndex = 0
+        Me.subeme_chi_edu_grade_label4.Text = "年生"
+        '
+        'subeme_chi_edu_year_label4
+        '
+        Me.subeme_chi_edu_year_label4.AutoSize = True
+        Me.subeme_chi_edu_year_label4.Location = New System.Drawing.Point(351, 8)
+        Me.subeme_chi_edu_year_label4.Name = "subeme_chi_edu_year_label4"
+        Me.subeme_chi_edu_year_label4.Size = New System.Drawing.Size(30, 12)
+        Me.subeme_chi_edu_year_label4.TabIndex = 1
+        Me.subeme_chi_edu_year_label4.Text = "学年"
+        '
+        'subeme_chi_edu_year_text4
+        '
+        Me.subeme_chi_edu_year_text4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_4BindingSource, "sch_status_grade", True))
+        Me.subeme_chi_edu_year_text4.Location = New System.Drawing.Point(387, 8)
+        Me.subeme_chi_edu_year_text4.Name = "subeme_chi_edu_year_text4"
+        Me.subeme_chi_edu_year_text4.Size = New System.Drawing.Size(20, 12)
+        Me.subeme_chi_edu_year_text4.TabIndex = 2
+        '
+        'subeme_chi_edu_status_label4
+        '
+        Me.subeme_chi_edu_status_label4.AutoSize = True
+        Me.subeme_chi_edu_status_label4.Location = New System.Drawing.Point(229, 8)
+        Me.subeme_chi_edu_status_label4.Name = "subeme_chi_edu_status_label4"
+        Me.subeme_chi_edu_status_label4.Size = New System.Drawing.Size(50, 12)
+        Me.subeme_chi_edu_status_label4.TabIndex = 3
+        Me.subeme_chi_edu_status_label4.Text = "就学状況"
+        '
+        'subeme_chi_edu_status_combo4
+        '
+        Me.subeme_chi_edu_status_combo4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_4BindingSource, "sch_status_mno", True))
+        Me.subeme_chi_edu_status_combo4.Location = New System.Drawing.Point(285, 8)
+        Me.subeme_chi_edu_status_combo4.Name = "subeme_chi_edu_status_combo4"
+        Me.subeme_chi_edu_status_combo4.Size = New System.Drawing.Size(60, 12)
+        Me.subeme_chi_edu_status_combo4.TabIndex = 4
+        '
+        'subeme_chi_edu_fs_age_label4
+        '
+        Me.subeme_chi_edu_fs_age_label4.AutoSize = True
+        Me.subeme_chi_edu_fs_age_label4.Location = New System.Drawing.Point(183, 8)
+        Me.subeme_chi_edu_fs_age_label4.Name = "subeme_chi_edu_fs_age_label4"
+        Me.subeme_chi_edu_fs_age_label4.Size = New System.Drawing.Size(40, 12)
+        Me.subeme_chi_edu_fs_age_label4.TabIndex = 5
+        '
+        'subeme_chi_edu_age_label4
+        '
+        Me.subeme_chi_edu_age_label4.AutoSize = True
+        Me.subeme_chi_edu_age_label4.Location = New System.Drawing.Point(147, 8)
+        Me.subeme_chi_edu_age_label4.Name = "subeme_chi_edu_age_label4"
+        Me.subeme_chi_edu_age_label4.Size = New System.Drawing.Size(30, 12)
+        Me.subeme_chi_edu_age_label4.TabIndex = 6
+        Me.subeme_chi_edu_age_label4.Text = "年齢"
+        '
+        'subeme_chi_edu_fsno_label4
+        '
+        Me.subeme_chi_edu_fsno_label4.AutoSize = True
+        Me.subeme_chi_edu_fsno_label4.Location = New System.Drawing.Point(5, 8)
+        Me.subeme_chi_edu_fsno_label4.Name = "subeme_chi_edu_fsno_label4"
+        Me.subeme_chi_edu_fsno_label4.Size = New System.Drawing.Size(40, 12)
+        Me.subeme_chi_edu_fsno_label4.TabIndex = 7
+        Me.subeme_chi_edu_fsno_label4.Text = "お子様"
+        '
+        'subeme_chi_edu_fsno_text4
+        '
+        Me.subeme_chi_edu_fsno_text4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_4BindingSource, "child_edu_fs_no", True))
+        Me.subeme_chi_edu_fsno_text4.Location = New System.Drawing.Point(51, 8)
+        Me.subeme_chi_edu_fsno_text4.Name = "subeme_chi_edu_fsno_text4"
+        Me.subeme_chi_edu_fsno_text4.Size = New System.Drawing.Size(90, 12)
+        Me.subeme_chi_edu_fsno_text4.TabIndex = 8
+        '
+        'subeme_chi_edu_school_val_panel4
+        '
+        Me.subeme_chi_edu_school_val_panel4.Controls.Add(Me.subeme_chi_edu_kind_school_val4)
+        Me.subeme_chi_edu_school_val_panel4.Controls.Add(Me.subeme_chi_edu_colleges_val_label4)
+        Me.subeme_chi_edu_school_val_panel4.Controls.Add(Me.subeme_chi_edu_college_val_det_btn4)
+        Me.subeme_chi_edu_school_val_panel4.Controls.Add(Me.subeme_chi_edu_college_val_label4)
+        Me.subeme_chi_edu_school_val_panel4.Controls.Add(Me.subeme_chi_edu_high_val_det_btn4)
+        Me.subeme_chi_edu_school_val_panel4.Controls.Add(Me.subeme_chi_edu_high_val_label4)
+        Me.subeme_chi_edu_school_val_panel4.Controls.Add(Me.subeme_chi_edu_mid_val_det_btn4)
+        Me.subeme_chi_edu_school_val_panel4.Controls.Add(Me.subeme_chi_edu_mid_val_label4)
+        Me.subeme_chi_edu_school_val_panel4.Controls.Add(Me.subeme_chi_edu_ele_val_det_btn4)
+        Me.subeme_chi_edu_school_val_panel4.Controls.Add(Me.subeme_chi_edu_ele_val_label4)
+        Me.subeme_chi_edu_school_val_panel4.Controls.Add(Me.subeme_chi_edu_kind_val_det_btn4)
+        Me.subeme_chi_edu_school_val_panel4.Controls.Add(Me.subeme_chi_edu_kind_val_label4)
+        Me.subeme_chi_edu_school_val_panel4.Controls.Add(Me.subeme_chi_edu_school_val_label4)
+        Me.subeme_chi_edu_school_val_panel4.Controls.Add(Me.subeme_chi_edu_ele_school_val4)
+        Me.subeme_chi_edu_school_val_panel4.Controls.Add(Me.subeme_chi_edu_mid_school_val4)
+        Me.subeme_chi_edu_school_val_panel4.Controls.Add(Me.subeme_chi_edu_high_school_val4)
+        Me.subeme_chi_edu_school_val_panel4.Controls.Add(Me.subeme_chi_edu_college_school_val4)
+        Me.subeme_chi_edu_school_val_panel4.Controls.Add(Me.subeme_chi_edu_school_test_val_btn4)
+        Me.subeme_chi_edu_school_val_panel4.Location = New System.Drawing.Point(3, 74)
+        Me.subeme_chi_edu_school_val_panel4.Name = "subeme_chi_edu_school_val_panel4"
+        Me.subeme_chi_edu_school_val_panel4.Size = New System.Drawing.Size(845, 46)
+        Me.subeme_chi_edu_school_val_panel4.TabIndex = 9
+        '
+        'subeme_chi_edu_kind_school_val4
+        '
+        Me.subeme_chi_edu_kind_school_val4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_4BindingSource, "kind_school_val", True))
+        Me.subeme_chi_edu_kind_school_val4.Location = New System.Drawing.Point(70, 19)
+        Me.subeme_chi_edu_kind_school_val4.Name = "subeme_chi_edu_kind_school_val4"
+        Me.subeme_chi_edu_kind_school_val4.Size = New System.Drawing.Size(58, 19)
+        Me.subeme_chi_edu_kind_school_val4.TabIndex = 0
+        '
+        'subeme_chi_edu_colleges_val_label4
+        '
+        Me.subeme_chi_edu_colleges_val_label4.AutoSize = True
+        Me.subeme_chi_edu_colleges_val_label4.Location = New System.Drawing.Point(620, 3)
+        Me.subeme_chi_edu_colleges_val_label4.Name = "subeme_chi_edu_colleges_val_label4"
+        Me.subeme_chi_edu_colleges_val_label4.Size = New System.Drawing.Size(100, 12)
+        Me.subeme_chi_edu_colleges_val_label4.TabIndex = 1
+        Me.subeme_chi_edu_colleges_val_label4.Text = "大学等"
+        '
+        'subeme_chi_edu_college_val_det_btn4
+        '
+        Me.subeme_chi_edu_college_val_det_btn4.Location = New System.Drawing.Point(570, 18)
+        Me.subeme_chi_edu_college_val_det_btn4.Name = "subeme_chi_edu_college_val_det_btn4"
+        Me.subeme_chi_edu_college_val_det_btn4.Size = New System.Drawing.Size(40, 21)
+        Me.subeme_chi_edu_college_val_det_btn4.TabIndex = 2
+        Me.subeme_chi_edu_college_val_det_btn4.Text = "詳細"
+        Me.subeme_chi_edu_college_val_det_btn4.UseVisualStyleBackColor = True
+        '
+        'subeme_chi_edu_college_val_label4
+        '
+        Me.subeme_chi_edu_college_val_label4.AutoSize = True
+        Me.subeme_chi_edu_college_val_label4.Location = New System.Drawing.Point(510, 3)
+        Me.subeme_chi_edu_college_val_label4.Name = "subeme_chi_edu_college_val_label4"
+        Me.subeme_chi_edu_college_val_label4.Size = New System.Drawing.Size(100, 12)
+        Me.subeme_chi_edu_college_val_label4.TabIndex = 3
+        Me.subeme_chi_edu_college_val_label4.Text = "大学"
+        '
+        'subeme_chi_edu_high_val_det_btn4
+        '
+        Me.subeme_chi_edu_high_val_det_btn4.Location = New System.Drawing.Point(460, 18)
+        Me.subeme_chi_edu_high_val_det_btn4.Name = "subeme_chi_edu_high_val_det_btn4"
+        Me.subeme_chi_edu_high_val_det_btn4.Size = New System.Drawing.Size(40, 21)
+        Me.subeme_chi_edu_high_val_det_btn4.TabIndex = 4
+        Me.subeme_chi_edu_high_val_det_btn4.Text = "詳細"
+        Me.subeme_chi_edu_high_val_det_btn4.UseVisualStyleBackColor = True
+        '
+        'subeme_chi_edu_high_val_label4
+        '
+        Me.subeme_chi_edu_high_val_label4.AutoSize = True
+        Me.subeme_chi_edu_high_val_label4.Location = New System.Drawing.Point(400, 3)
+        Me.subeme_chi_edu_high_val_label4.Name = "subeme_chi_edu_high_val_label4"
+        Me.subeme_chi_edu_high_val_label4.Size = New System.Drawing.Size(100, 12)
+        Me.subeme_chi_edu_high_val_label4.TabIndex = 5
+        Me.subeme_chi_edu_high_val_label4.Text = "高校"
+        '
+        'subeme_chi_edu_mid_val_det_btn4
+        '
+        Me.subeme_chi_edu_mid_val_det_btn4.Location = New System.Drawing.Point(350, 18)
+        Me.subeme_chi_edu_mid_val_det_btn4.Name = "subeme_chi_edu_mid_val_det_btn4"
+        Me.subeme_chi_edu_mid_val_det_btn4.Size = New System.Drawing.Size(40, 21)
+        Me.subeme_chi_edu_mid_val_det_btn4.TabIndex = 6
+        Me.subeme_chi_edu_mid_val_det_btn4.Text = "詳細"
+        Me.subeme_chi_edu_mid_val_det_btn4.UseVisualStyleBackColor = True
+        '
+        'subeme_chi_edu_mid_val_label4
+        '
+        Me.subeme_chi_edu_mid_val_label4.AutoSize = True
+        Me.subeme_chi_edu_mid_val_label4.Location = New System.Drawing.Point(290, 3)
+        Me.subeme_chi_edu_mid_val_label4.Name = "subeme_chi_edu_mid_val_label4"
+        Me.subeme_chi_edu_mid_val_label4.Size = New System.Drawing.Size(100, 12)
+        Me.subeme_chi_edu_mid_val_label4.TabIndex = 7
+        Me.subeme_chi_edu_mid_val_label4.Text = "中学校"
+        '
+        'subeme_chi_edu_ele_val_det_btn4
+        '
+        Me.subeme_chi_edu_ele_val_det_btn4.Location = New System.Drawing.Point(240, 18)
+        Me.subeme_chi_edu_ele_val_det_btn4.Name = "subeme_chi_edu_ele_val_det_btn4"
+        Me.subeme_chi_edu_ele_val_det_btn4.Size = New System.Drawing.Size(40, 21)
+        Me.subeme_chi_edu_ele_val_det_btn4.TabIndex = 8
+        Me.subeme_chi_edu_ele_val_det_btn4.Text = "詳細"
+        Me.subeme_chi_edu_ele_val_det_btn4.UseVisualStyleBackColor = True
+        '
+        'subeme_chi_edu_ele_val_label4
+        '
+        Me.subeme_chi_edu_ele_val_label4.AutoSize = True
+        Me.subeme_chi_edu_ele_val_label4.Location = New System.Drawing.Point(180, 3)
+        Me.subeme_chi_edu_ele_val_label4.Name = "subeme_chi_edu_ele_val_label4"
+        Me.subeme_chi_edu_ele_val_label4.Size = New System.Drawing.Size(100, 12)
+        Me.subeme_chi_edu_ele_val_label4.TabIndex = 9
+        Me.subeme_chi_edu_ele_val_label4.Text = "小学校"
+        '
+        'subeme_chi_edu_kind_val_det_btn4
+        '
+        Me.subeme_chi_edu_kind_val_det_btn4.Location = New System.Drawing.Point(130, 18)
+        Me.subeme_chi_edu_kind_val_det_btn4.Name = "subeme_chi_edu_kind_val_det_btn4"
+        Me.subeme_chi_edu_kind_val_det_btn4.Size = New System.Drawing.Size(40, 21)
+        Me.subeme_chi_edu_kind_val_det_btn4.TabIndex = 10
+        Me.subeme_chi_edu_kind_val_det_btn4.Text = "詳細"
+        Me.subeme_chi_edu_kind_val_det_btn4.UseVisualStyleBackColor = True
+        '
+        'subeme_chi_edu_kind_val_label4
+        '
+        Me.subeme_chi_edu_kind_val_label4.AutoSize = True
+        Me.subeme_chi_edu_kind_val_label4.Location = New System.Drawing.Point(70, 3)
+        Me.subeme_chi_edu_kind_val_label4.Name = "subeme_chi_edu_kind_val_label4"
+        Me.subeme_chi_edu_kind_val_label4.Size = New System.Drawing.Size(100, 12)
+        Me.subeme_chi_edu_kind_val_label4.TabIndex = 11
+        Me.subeme_chi_edu_kind_val_label4.Text = "幼稚園"
+        '
+        'subeme_chi_edu_school_val_label4
+        '
+        Me.subeme_chi_edu_school_val_label4.AutoSize = True
+        Me.subeme_chi_edu_school_val_label4.Location = New System.Drawing.Point(5, 24)
+        Me.subeme_chi_edu_school_val_label4.Name = "subeme_chi_edu_school_val_label4"
+        Me.subeme_chi_edu_school_val_label4.Size = New System.Drawing.Size(60, 12)
+        Me.subeme_chi_edu_school_val_label4.TabIndex = 12
+        Me.subeme_chi_edu_school_val_label4.Text = "教育費"
+        '
+        'subeme_chi_edu_ele_school_val4
+        '
+        Me.subeme_chi_edu_ele_school_val4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_4BindingSource, "ele_school_val", True))
+        Me.subeme_chi_edu_ele_school_val4.Location = New System.Drawing.Point(180, 19)
+        Me.subeme_chi_edu_ele_school_val4.Name = "subeme_chi_edu_ele_school_val4"
+        Me.subeme_chi_edu_ele_school_val4.Size = New System.Drawing.Size(58, 19)
+        Me.subeme_chi_edu_ele_school_val4.TabIndex = 13
+        '
+        'subeme_chi_edu_mid_school_val4
+        '
+        Me.subeme_chi_edu_mid_school_val4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_4BindingSource, "mid_school_val", True))
+        Me.subeme_chi_edu_mid_school_val4.Location = New System.Drawing.Point(290, 19)
+        Me.subeme_chi_edu_mid_school_val4.Name = "subeme_chi_edu_mid_school_val4"
+        Me.subeme_chi_edu_mid_school_val4.Size = New System.Drawing.Size(58, 19)
+        Me.subeme_chi_edu_mid_school_val4.TabIndex = 14
+        '
+        'subeme_chi_edu_high_school_val4
+        '
+        Me.subeme_chi_edu_high_school_val4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_4BindingSource, "high_school_val", True))
+        Me.subeme_chi_edu_high_school_val4.Location = New System.Drawing.Point(400, 19)
+        Me.subeme_chi_edu_high_school_val4.Name = "subeme_chi_edu_high_school_val4"
+        Me.subeme_chi_edu_high_school_val4.Size = New System.Drawing.Size(58, 19)
+        Me.subeme_chi_edu_high_school_val4.TabIndex = 15
+        '
+        'subeme_chi_edu_college_school_val4
+        '
+        Me.subeme_chi_edu_college_school_val4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_4BindingSource, "univ_school_val", True))
+        Me.subeme_chi_edu_college_school_val4.Location = New System.Drawing.Point(510, 19)
+        Me.subeme_chi_edu_college_school_val4.Name = "subeme_chi_edu_college_school_val4"
+        Me.subeme_chi_edu_college_school_val4.Size = New System.Drawing.Size(58, 19)
+        Me.subeme_chi_edu_college_school_val4.TabIndex = 16
+        '
+        'subeme_chi_edu_school_test_val_btn4
+        '
+        Me.subeme_chi_edu_school_test_val_btn4.Location = New System.Drawing.Point(620, 17)
+        Me.subeme_chi_edu_school_test_val_btn4.Name = "subeme_chi_edu_school_test_val_btn4"
+        Me.subeme_chi_edu_school_test_val_btn4.Size = New System.Drawing.Size(100, 23)
+        Me.subeme_chi_edu_school_test_val_btn4.TabIndex = 17
+        Me.subeme_chi_edu_school_test_val_btn4.Text = "教育費参考資料"
+        Me.subeme_chi_edu_school_test_val_btn4.UseVisualStyleBackColor = True
+        '
+        'subeme_chi_edu_school_type_panel4
+        '
+        Me.subeme_chi_edu_school_type_panel4.Controls.Add(Me.subeme_chi_edu_area_mno4)
+        Me.subeme_chi_edu_school_type_panel4.Controls.Add(Me.subeme_chi_edu_area_label4)
+        Me.subeme_chi_edu_school_type_panel4.Controls.Add(Me.subeme_chi_edu_study_mno4)
+        Me.subeme_chi_edu_school_type_panel4.Controls.Add(Me.subeme_chi_edu_colleges_label4)
+        Me.subeme_chi_edu_school_type_panel4.Controls.Add(Me.subeme_chi_edu_college_mno4)
+        Me.subeme_chi_edu_school_type_panel4.Controls.Add(Me.subeme_chi_edu_high_school_mno4)
+        Me.subeme_chi_edu_school_type_panel4.Controls.Add(Me.subeme_chi_edu_mid_school_mno4)
+        Me.subeme_chi_edu_school_type_panel4.Controls.Add(Me.subeme_chi_edu_ele_school_mno4)
+        Me.subeme_chi_edu_school_type_panel4.Controls.Add(Me.subeme_chi_edu_kind_school_mno4)
+        Me.subeme_chi_edu_school_type_panel4.Controls.Add(Me.subeme_chi_edu_school_type_label4)
+        Me.subeme_chi_edu_school_type_panel4.Controls.Add(Me.subeme_chi_edu_college_label4)
+        Me.subeme_chi_edu_school_type_panel4.Controls.Add(Me.subeme_chi_edu_high_school_label4)
+        Me.subeme_chi_edu_school_type_panel4.Controls.Add(Me.subeme_chi_edu_mid_school_label4)
+        Me.subeme_chi_edu_school_type_panel4.Controls.Add(Me.subeme_chi_edu_ele_school_label4)
+        Me.subeme_chi_edu_school_type_panel4.Controls.Add(Me.subeme_chi_edu_kind_school_label4)
+        Me.subeme_chi_edu_school_type_panel4.Location = New System.Drawing.Point(3, 26)
+        Me.subeme_chi_edu_school_type_panel4.Name = "subeme_chi_edu_school_type_panel4"
+        Me.subeme_chi_edu_school_type_panel4.Size = New System.Drawing.Size(941, 46)
+        Me.subeme_chi_edu_school_type_panel4.TabIndex = 10
+        '
+        'subeme_chi_edu_area_mno4
+        '
+        Me.subeme_chi_edu_area_mno4.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl2_4BindingSource, "area_mno", True))
+        Me.subeme_chi_edu_area_mno4.DataSource = Me.Areamst32BindingSource
+        Me.subeme_chi_edu_area_mno4.DisplayMember = "area_name"
+        Me.subeme_chi_edu_area_mno4.FormattingEnabled = True
+        Me.subeme_chi_edu_area_mno4.Location = New System.Drawing.Point(730, 19)
+        Me.subeme_chi_edu_area_mno4.Name = "subeme_chi_edu_area_mno4"
+        Me.subeme_chi_edu_area_mno4.Size = New System.Drawing.Size(100, 20)
+        Me.subeme_chi_edu_area_mno4.TabIndex = 0
+        Me.subeme_chi_edu_area_mno4.ValueMember = "area_name"
+        '
+        'subeme_chi_edu_area_label4
+        '
+        Me.subeme_chi_edu_area_label4.AutoSize = True
+        Me.subeme_chi_edu_area_label4.Location = New System.Drawing.Point(730, 3)
+        Me.subeme_chi_edu_area_label4.Name = "subeme_chi_edu_area_label4"
+        Me.subeme_chi_edu_area_label4.Size = New System.Drawing.Size(100, 12)
+        Me.subeme_chi_edu_area_label4.TabIndex = 1
+        Me.subeme_chi_edu_area_label4.Text = "住まい"
+        '
+        'subeme_chi_edu_study_mno4
+        '
+        Me.subeme_chi_edu_study_mno4.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl2_4BindingSource, "study_mno", True))
+        Me.subeme_chi_edu_study_mno4.DataSource = Me.Studymst32BindingSource
+        Me.subeme_chi_edu_study_mno4.DisplayMember = "study_name"
+        Me.subeme_chi_edu_study_mno4.FormattingEnabled = True
+        Me.subeme_chi_edu_study_mno4.Location = New System.Drawing.Point(620, 19)
+        Me.subeme_chi_edu_study_mno4.Name = "subeme_chi_edu_study_mno4"
+        Me.subeme_chi_edu_study_mno4.Size = New System.Drawing.Size(100, 20)
+        Me.subeme_chi_edu_study_mno4.TabIndex = 2
+        Me.subeme_chi_edu_study_mno4.ValueMember = "study_name"
+        '
+        'subeme_chi_edu_colleges_label4
+        '
+        Me.subeme_chi_edu_colleges_label4.AutoSize = True
+        Me.subeme_chi_edu_colleges_label4.Location = New System.Drawing.Point(620, 3)
+        Me.subeme_chi_edu_colleges_label4.Name = "subeme_chi_edu_colleges_label4"
+        Me.subeme_chi_edu_colleges_label4.Size = New System.Drawing.Size(100, 12)
+        Me.subeme_chi_edu_colleges_label4.TabIndex = 3
+        Me.subeme_chi_edu_colleges_label4.Text = "学部"
+        '
+        'subeme_chi_edu_college_mno4
+        '
+        Me.subeme_chi_edu_college_mno4.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl2_4BindingSource, "collenge_mno", True))
+        Me.subeme_chi_edu_college_mno4.DataSource = Me.Collengemst32BindingSource
+        Me.subeme_chi_edu_college_mno4.DisplayMember = "collenge_name"
+        Me.subeme_chi_edu_college_mno4.FormattingEnabled = True
+        Me.subeme_chi_edu_college_mno4.Location = New System.Drawing.Point(510, 19)
+        Me.subeme_chi_edu_college_mno4.Name = "subeme_chi_edu_college_mno4"
+        Me.subeme_chi_edu_college_mno4.Size = New System.Drawing.Size(100, 20)
+        Me.subeme_chi_edu_college_mno4.TabIndex = 4
+        Me.subeme_chi_edu_college_mno4.ValueMember = "collenge_name"
+        '
+        'subeme_chi_edu_high_school_mno4
+        '
+        Me.subeme_chi_edu_high_school_mno4.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl2_4BindingSource, "high_school_mno", True))
+        Me.subeme_chi_edu_high_school_mno4.DataSource = Me.Schoolmstse3BindingSource
+        Me.subeme_chi_edu_high_school_mno4.DisplayMember = "school_name"
+        Me.subeme_chi_edu_high_school_mno4.FormattingEnabled = True
+        Me.subeme_chi_edu_high_school_mno4.Location = New System.Drawing.Point(400, 19)
+        Me.subeme_chi_edu_high_school_mno4.Name = "subeme_chi_edu_high_school_mno4"
+        Me.subeme_chi_edu_high_school_mno4.Size = New System.Drawing.Size(100, 20)
+        Me.subeme_chi_edu_high_school_mno4.TabIndex = 5
+        Me.subeme_chi_edu_high_school_mno4.ValueMember = "school_name"
+        '
+        'subeme_chi_edu_mid_school_mno4
+        '
+        Me.subeme_chi_edu_mid_school_mno4.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl2_4BindingSource, "mid_school_mno", True))
+        Me.subeme_chi_edu_mid_school_mno4.DataSource = Me.Schoolmstse31BindingSource
+        Me.subeme_chi_edu_mid_school_mno4.DisplayMember = "school_name"
+        Me.subeme_chi_edu_mid_school_mno4.FormattingEnabled = True
+        Me.subeme_chi_edu_mid_school_mno4.Location = New System.Drawing.Point(290, 19)
+        Me.subeme_chi_edu_mid_school_mno4.Name = "subeme_chi_edu_mid_school_mno4"
+        Me.subeme_chi_edu_mid_school_mno4.Size = New System.Drawing.Size(100, 20)
+        Me.subeme_chi_edu_mid_school_mno4.TabIndex = 6
+        Me.subeme_chi_edu_mid_school_mno4.ValueMember = "school_name"
+        '
+        'subeme_chi_edu_ele_school_mno4
+        '
+        Me.subeme_chi_edu_ele_school_mno4.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl2_4BindingSource, "ele_school_mno", True))
+        Me.subeme_chi_edu_ele_school_mno4.DataSource = Me.Schoolmstse32BindingSource
+        Me.subeme_chi_edu_ele_school_mno4.DisplayMember = "school_name"
+        Me.subeme_chi_edu_ele_school_mno4.FormattingEnabled = True
+        Me.subeme_chi_edu_ele_school_mno4.Location = New System.Drawing.Point(180, 19)
+        Me.subeme_chi_edu_ele_school_mno4.Name = "subeme_chi_edu_ele_school_mno4"
+        Me.subeme_chi_edu_ele_school_mno4.Size = New System.Drawing.Size(100, 20)
+        Me.subeme_chi_edu_ele_school_mno4.TabIndex = 7
+        Me.subeme_chi_edu_ele_school_mno4.ValueMember = "school_name"
+        '
+        'subeme_chi_edu_kind_school_mno4
+        '
+        Me.subeme_chi_edu_kind_school_mno4.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl2_4BindingSource, "kind_school_mno", True))
+        Me.subeme_chi_edu_kind_school_mno4.DataSource = Me.Schoolmstse33BindingSource
+        Me.subeme_chi_edu_kind_school_mno4.DisplayMember = "school_name"
+        Me.subeme_chi_edu_kind_school_mno4.FormattingEnabled = True
+        Me.subeme_chi_edu_kind_school_mno4.Location = New System.Drawing.Point(70, 19)
+        Me.subeme_chi_edu_kind_school_mno4.Name = "subeme_chi_edu_kind_school_mno4"
+        Me.subeme_chi_edu_kind_school_mno4.Size = New System.Drawing.Size(100, 20)
+        Me.subeme_chi_edu_kind_school_mno4.TabIndex = 8
+        Me.subeme_chi_edu_kind_school_mno4.ValueMember = "school_name"
+        '
+        'subeme_chi_edu_school_type_label4
+        '
+        Me.subeme_chi_edu_school_type_label4.AutoSize = True
+        Me.subeme_chi_edu_school_type_label4.Location = New System.Drawing.Point(5, 24)
+        Me.subeme_chi_edu_school_type_label4.Name = "subeme_chi_edu_school_type_label4"
+        Me.subeme_chi_edu_school_type_label4.Size = New System.Drawing.Size(60, 12)
+        Me.subeme_chi_edu_school_type_label4.TabIndex = 9
+        Me.subeme_chi_edu_school_type_label4.Text = "学校種別"
+        '
+        'subeme_chi_edu_college_label4
+        '
+        Me.subeme_chi_edu_college_label4.AutoSize = True
+        Me.subeme_chi_edu_college_label4.Location = New System.Drawing.Point(510, 3)
+        Me.subeme_chi_edu_college_label4.Name = "subeme_chi_edu_college_label4"
+        Me.subeme_chi_edu_college_label4.Size = New System.Drawing.Size(100, 12)
+        Me.subeme_chi_edu_college_label4.TabIndex = 10
+        Me.subeme_chi_edu_college_label4.Text = "大学"
+        '
+        'subeme_chi_edu_high_school_label4
+        '
+        Me.subeme_chi_edu_high_school_label4.AutoSize = True
+        Me.subeme_chi_edu_high_school_label4.Location = New System.Drawing.Point(400, 3)
+        Me.subeme_chi_edu_high_school_label4.Name = "subeme_chi_edu_high_school_label4"
+        Me.subeme_chi_edu_high_school_label4.Size = New System.Drawing.Size(100, 12)
+        Me.subeme_chi_edu_high_school_label4.TabIndex = 11
+        Me.subeme_chi_edu_high_school_label4.Text = "高校"
+        '
+        'subeme_chi_edu_mid_school_label4
+        '
+        Me.subeme_chi_edu_mid_school_label4.AutoSize = True
+        Me.subeme_chi_edu_mid_school_label4.Location = New System.Drawing.Point(290, 3)
+        Me.subeme_chi_edu_mid_school_label4.Name = "subeme_chi_edu_mid_school_label4"
+        Me.subeme_chi_edu_mid_school_label4.Size = New System.Drawing.Size(100, 12)
+        Me.subeme_chi_edu_mid_school_label4.TabIndex = 12
+        Me.subeme_chi_edu_mid_school_label4.Text = "中学校"
+        '
+        'subeme_chi_edu_ele_school_label4
+        '
+        Me.subeme_chi_edu_ele_school_label4.AutoSize = True
+        Me.subeme_chi_edu_ele_school_label4.Location = New System.Drawing.Point(180, 3)
+        Me.subeme_chi_edu_ele_school_label4.Name = "subeme_chi_edu_ele_school_label4"
+        Me.subeme_chi_edu_ele_school_label4.Size = New System.Drawing.Size(100, 12)
+        Me.subeme_chi_edu_ele_school_label4.TabIndex = 13
+        Me.subeme_chi_edu_ele_school_label4.Text = "小学校"
+        '
+        'subeme_chi_edu_kind_school_label4
+        '
+        Me.subeme_chi_edu_kind_school_label4.AutoSize = True
+        Me.subeme_chi_edu_kind_school_label4.Location = New System.Drawing.Point(70, 3)
+        Me.subeme_chi_edu_kind_school_label4.Name = "subeme_chi_edu_kind_school_label4"
+        Me.subeme_chi_edu_kind_school_label4.Size = New System.Drawing.Size(100, 12)
+        Me.subeme_chi_edu_kind_school_label4.TabIndex = 14
+        Me.subeme_chi_edu_kind_school_label4.Text = "幼稚園"
+        '
+        'subeme_chi_edu_all_val_panel4
+        '
+        Me.subeme_chi_edu_all_val_panel4.Controls.Add(Me.subeme_chi_edu_all_vals_label4)
+        Me.subeme_chi_edu_all_val_panel4.Controls.Add(Me.subeme_chi_edu_all_val_label4)
+        Me.subeme_chi_edu_all_val_panel4.Controls.Add(Me.subeme_chi_edu_all_upval_label4)
+        Me.subeme_chi_edu_all_val_panel4.Location = New System.Drawing.Point(851, 74)
+        Me.subeme_chi_edu_all_val_panel4.Name = "subeme_chi_edu_all_val_panel4"
+        Me.subeme_chi_edu_all_val_panel4.Size = New System.Drawing.Size(91, 46)
+        Me.subeme_chi_edu_all_val_panel4.TabIndex = 11
+        '
+        'subeme_chi_edu_all_vals_label4
+        '
+        Me.subeme_chi_edu_all_vals_label4.AutoSize = True
+        Me.subeme_chi_edu_all_vals_label4.Location = New System.Drawing.Point(3, 3)
+        Me.subeme_chi_edu_all_vals_label4.Name = "subeme_chi_edu_all_vals_label4"
+        Me.subeme_chi_edu_all_vals_label4.Size = New System.Drawing.Size(60, 12)
+        Me.subeme_chi_edu_all_vals_label4.TabIndex = 0
+        Me.subeme_chi_edu_all_vals_label4.Text = "合計金額"
+        '
+        'subeme_chi_edu_all_val_label4
+        '
+        Me.subeme_chi_edu_all_val_label4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_4BindingSource, "all_val", True))
+        Me.subeme_chi_edu_all_val_label4.Location = New System.Drawing.Point(3, 17)
+        Me.subeme_chi_edu_all_val_label4.Name = "subeme_chi_edu_all_val_label4"
+        Me.subeme_chi_edu_all_val_label4.Size = New System.Drawing.Size(80, 12)
+        Me.subeme_chi_edu_all_val_label4.TabIndex = 1
+        '
+        'subeme_chi_edu_all_upval_label4
+        '
+        Me.subeme_chi_edu_all_upval_label4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_4BindingSource, "upall_val", True))
+        Me.subeme_chi_edu_all_upval_label4.Location = New System.Drawing.Point(3, 30)
+        Me.subeme_chi_edu_all_upval_label4.Name = "subeme_chi_edu_all_upval_label4"
+        Me.subeme_chi_edu_all_upval_label4.Size = New System.Drawing.Size(80, 12)
+        Me.subeme_chi_edu_all_upval_label4.TabIndex = 2
+        '
+        'subeme_chi_edu5
+        '
+        Me.subeme_chi_edu5.Controls.Add(Me.subeme_chi_edu_grade_label5)
+        Me.subeme_chi_edu5.Controls.Add(Me.subeme_chi_edu_year_label5)
+        Me.subeme_chi_edu5.Controls.Add(Me.subeme_chi_edu_year_text5)
+        Me.subeme_chi_edu5.Controls.Add(Me.subeme_chi_edu_status_label5)
+        Me.subeme_chi_edu5.Controls.Add(Me.subeme_chi_edu_status_combo5)
+        Me.subeme_chi_edu5.Controls.Add(Me.subeme_chi_edu_fs_age_label5)
+        Me.subeme_chi_edu5.Controls.Add(Me.subeme_chi_edu_age_label5)
+        Me.subeme_chi_edu5.Controls.Add(Me.subeme_chi_edu_fsno_label5)
+        Me.subeme_chi_edu5.Controls.Add(Me.subeme_chi_edu_fsno_text5)
+        Me.subeme_chi_edu5.Controls.Add(Me.subeme_chi_edu_school_val_panel5)
+        Me.subeme_chi_edu5.Controls.Add(Me.subeme_chi_edu_school_type_panel5)
+        Me.subeme_chi_edu5.Controls.Add(Me.subeme_chi_edu_all_val_panel5)
+        Me.subeme_chi_edu5.Dock = System.Windows.Forms.DockStyle.Top
+        Me.subeme_chi_edu5.Location = New System.Drawing.Point(6, 550)
+        Me.subeme_chi_edu5.Name = "subeme_chi_edu5"
+        Me.subeme_chi_edu5.Size = New System.Drawing.Size(951, 124)
+        Me.subeme_chi_edu5.TabIndex = 6
+        '
+        'subeme_chi_edu_grade_label5
+        '
+        Me.subeme_chi_edu_grade_label5.AutoSize = True
+        Me.subeme_chi_edu_grade_label5.Location = New System.Drawing.Point(413, 8)
+        Me.subeme_chi_edu_grade_label5.Name = "subeme_chi_edu_grade_label5"
+        Me.subeme_chi_edu_grade_label5.Size = New System.Drawing.Size(30, 12)
+        Me.subeme_chi_edu_grade_label5.TabIndex = 0
+        Me.subeme_chi_edu_grade_label5.Text = "年生"
+        '
+        'subeme_chi_edu_year_label5
+        '
+        Me.subeme_chi_edu_year_label5.AutoSize = True
+        Me.subeme_chi_edu_year_label5.Location = New System.Drawing.Point(351, 8)
+        Me.subeme_chi_edu_year_label5.Name = "subeme_chi_edu_year_label5"
+        Me.subeme_chi_edu_year_label5.Size = New System.Drawing.Size(30, 12)
+        Me.subeme_chi_edu_year_label5.TabIndex = 1
+        Me.subeme_chi_edu_year_label5.Text = "学年"
+        '
+        'subeme_chi_edu_year_text5
+        '
+        Me.subeme_chi_edu_year_text5.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_5BindingSource, "sch_status_grade", True))
+        Me.subeme_chi_edu_year_text5.Location = New System.Drawing.Point(387, 8)
+        Me.subeme_chi_edu_year_text5.Name = "subeme_chi_edu_year_text5"
+        Me.subeme_chi_edu_year_text5.Size = New System.Drawing.Size(20, 12)
+        Me.subeme_chi_edu_year_text5.TabIndex = 2
+        '
+        'subeme_chi_edu_status_label5
+        '
+        Me.subeme_chi_edu_status_label5.AutoSize = True
+        Me.subeme_chi_edu_status_label5.Location = New System.Drawing.Point(229, 8)
+        Me.subeme_chi_edu_status_label5.Name = "subeme_chi_edu_status_label5"
+        Me.subeme_chi_edu_status_label5.Size = New System.Drawing.Size(50, 12)
+        Me.subeme_chi_edu_status_label5.TabIndex = 3
+        Me.subeme_chi_edu_status_label5.Text = "就学状況"
+        '
+        'subeme_chi_edu_status_combo5
+        '
+        Me.subeme_chi_edu_status_combo5.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_5BindingSource, "sch_status_mno", True))
+        Me.subeme_chi_edu_status_combo5.Location = New System.Drawing.Point(285, 8)
+        Me.subeme_chi_edu_status_combo5.Name = "subeme_chi_edu_status_combo5"
+        Me.subeme_chi_edu_status_combo5.Size = New System.Drawing.Size(60, 12)
+        Me.subeme_chi_edu_status_combo5.TabIndex = 4
+        '
+        'subeme_chi_edu_fs_age_label5
+        '
+        Me.subeme_chi_edu_fs_age_label5.AutoSize = True
+        Me.subeme_chi_edu_fs_age_label5.Location = New System.Drawing.Point(183, 8)
+        Me.subeme_chi_edu_fs_age_label5.Name = "subeme_chi_edu_fs_age_label5"
+        Me.subeme_chi_edu_fs_age_label5.Size = New System.Drawing.Size(40, 12)
+        Me.subeme_chi_edu_fs_age_label5.TabIndex = 5
+        '
+        'subeme_chi_edu_age_label5
+        '
+        Me.subeme_chi_edu_age_label5.AutoSize = True
+        Me.subeme_chi_edu_age_label5.Location = New System.Drawing.Point(147, 8)
+        Me.subeme_chi_edu_age_label5.Name = "subeme_chi_edu_age_label5"
+        Me.subeme_chi_edu_age_label5.Size = New System.Drawing.Size(30, 12)
+        Me.subeme_chi_edu_age_label5.TabIndex = 6
+        Me.subeme_chi_edu_age_label5.Text = "年齢"
+        '
+        'subeme_chi_edu_fsno_label5
+        '
+        Me.subeme_chi_edu_fsno_label5.AutoSize = True
+        Me.subeme_chi_edu_fsno_label5.Location = New System.Drawing.Point(5, 8)
+        Me.subeme_chi_edu_fsno_label5.Name = "subeme_chi_edu_fsno_label5"
+        Me.subeme_chi_edu_fsno_label5.Size = New System.Drawing.Size(40, 12)
+        Me.subeme_chi_edu_fsno_label5.TabIndex = 7
+        Me.subeme_chi_edu_fsno_label5.Text = "お子様"
+        '
+        'subeme_chi_edu_fsno_text5
+        '
+        Me.subeme_chi_edu_fsno_text5.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_5BindingSource, "child_edu_fs_no", True))
+        Me.subeme_chi_edu_fsno_text5.Location = New System.Drawing.Point(51, 8)
+        Me.subeme_chi_edu_fsno_text5.Name = "subeme_chi_edu_fsno_text5"
+        Me.subeme_chi_edu_fsno_text5.Size = New System.Drawing.Size(90, 12)
+        Me.subeme_chi_edu_fsno_text5.TabIndex = 8
+        '
+        'subeme_chi_edu_school_val_panel5
+        '
+        Me.subeme_chi_edu_school_val_panel5.Controls.Add(Me.subeme_chi_edu_kind_school_val5)
+        Me.subeme_chi_edu_school_val_panel5.Controls.Add(Me.subeme_chi_edu_colleges_val_label5)
+        Me.subeme_chi_edu_school_val_panel5.Controls.Add(Me.subeme_chi_edu_college_val_det_btn5)
+        Me.subeme_chi_edu_school_val_panel5.Controls.Add(Me.subeme_chi_edu_college_val_label5)
+        Me.subeme_chi_edu_school_val_panel5.Controls.Add(Me.subeme_chi_edu_high_val_det_btn5)
+        Me.subeme_chi_edu_school_val_panel5.Controls.Add(Me.subeme_chi_edu_high_val_label5)
+        Me.subeme_chi_edu_school_val_panel5.Controls.Add(Me.subeme_chi_edu_mid_val_det_btn5)
+        Me.subeme_chi_edu_school_val_panel5.Controls.Add(Me.subeme_chi_edu_mid_val_label5)
+        Me.subeme_chi_edu_school_val_panel5.Controls.Add(Me.subeme_chi_edu_ele_val_det_btn5)
+        Me.subeme_chi_edu_school_val_panel5.Controls.Add(Me.subeme_chi_edu_ele_val_label5)
+        Me.subeme_chi_edu_school_val_panel5.Controls.Add(Me.subeme_chi_edu_kind_val_det_btn5)
+        Me.subeme_chi_edu_school_val_panel5.Controls.Add(Me.subeme_chi_edu_kind_val_label5)
+        Me.subeme_chi_edu_school_val_panel5.Controls.Add(Me.subeme_chi_edu_school_val_label5)
+        Me.subeme_chi_edu_school_val_panel5.Controls.Add(Me.subeme_chi_edu_ele_school_val5)
+        Me.subeme_chi_edu_school_val_panel5.Controls.Add(Me.subeme_chi_edu_mid_school_val5)
+        Me.subeme_chi_edu_school_val_panel5.Controls.Add(Me.subeme_chi_edu_high_school_val5)
+        Me.subeme_chi_edu_school_val_panel5.Controls.Add(Me.subeme_chi_edu_college_school_val5)
+        Me.subeme_chi_edu_school_val_panel5.Controls.Add(Me.subeme_chi_edu_school_test_val_btn5)
+        Me.subeme_chi_edu_school_val_panel5.Location = New System.Drawing.Point(3, 74)
+        Me.subeme_chi_edu_school_val_panel5.Name = "subeme_chi_edu_school_val_panel5"
+        Me.subeme_chi_edu_school_val_panel5.Size = New System.Drawing.Size(845, 46)
+        Me.subeme_chi_edu_school_val_panel5.TabIndex = 9
+        '
+        'subeme_chi_edu_kind_school_val5
+        '
+        Me.subeme_chi_edu_kind_school_val5.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_5BindingSource, "kind_school_val", True))
+        Me.subeme_chi_edu_kind_school_val5.Location = New System.Drawing.Point(70, 19)
+        Me.subeme_chi_edu_kind_school_val5.Name = "subeme_chi_edu_kind_school_val5"
+        Me.subeme_chi_edu_kind_school_val5.Size = New System.Drawing.Size(58, 19)
+        Me.subeme_chi_edu_kind_school_val5.TabIndex = 0
+        '
+        'subeme_chi_edu_colleges_val_label5
+        '
+        Me.subeme_chi_edu_colleges_val_label5.AutoSize = True
+        Me.subeme_chi_edu_colleges_val_label5.Location = New System.Drawing.Point(620, 3)
+        Me.subeme_chi_edu_colleges_val_label5.Name = "subeme_chi_edu_colleges_val_label5"
+        Me.subeme_chi_edu_colleges_val_label5.Size = New System.Drawing.Size(100, 12)
+        Me.subeme_chi_edu_colleges_val_label5.TabIndex = 1
+        Me.subeme_chi_edu_colleges_val_label5.Text = "大学等"
+        '
+        'subeme_chi_edu_college_val_det_btn5
+        '
+        Me.subeme_chi_edu_college_val_det_btn5.Location = New System.Drawing.Point(570, 18)
+        Me.subeme_chi_edu_college_val_det_btn5.Name = "subeme_chi_edu_college_val_det_btn5"
+        Me.subeme_chi_edu_college_val_det_btn5.Size = New System.Drawing.Size(40, 21)
+        Me.subeme_chi_edu_college_val_det_btn5.TabIndex = 2
+        Me.subeme_chi_edu_college_val_det_btn5.Text = "詳細"
+        Me.subeme_chi_edu_college_val_det_btn5.UseVisualStyleBackColor = True
+        '
+        'subeme_chi_edu_college_val_label5
+        '
+        Me.subeme_chi_edu_college_val_label5.AutoSize = True
+        Me.subeme_chi_edu_college_val_label5.Location = New System.Drawing.Point(510, 3)
+        Me.subeme_chi_edu_college_val_label5.Name = "subeme_chi_edu_college_val_label5"
+        Me.subeme_chi_edu_college_val_label5.Size = New System.Drawing.Size(100, 12)
+        Me.subeme_chi_edu_college_val_label5.TabIndex = 3
+        Me.subeme_chi_edu_college_val_label5.Text = "大学"
+        '
+        'subeme_chi_edu_high_val_det_btn5
+        '
+        Me.subeme_chi_edu_high_val_det_btn5.Location = New System.Drawing.Point(460, 18)
+        Me.subeme_chi_edu_high_val_det_btn5.Name = "subeme_chi_edu_high_val_det_btn5"
+        Me.subeme_chi_edu_high_val_det_btn5.Size = New System.Drawing.Size(40, 21)
+        Me.subeme_chi_edu_high_val_det_btn5.TabIndex = 4
+        Me.subeme_chi_edu_high_val_det_btn5.Text = "詳細"
+        Me.subeme_chi_edu_high_val_det_btn5.UseVisualStyleBackColor = True
+        '
+        'subeme_chi_edu_high_val_label5
+        '
+        Me.subeme_chi_edu_high_val_label5.AutoSize = True
+        Me.subeme_chi_edu_high_val_label5.Location = New System.Drawing.Point(400, 3)
+        Me.subeme_chi_edu_high_val_label5.Name = "subeme_chi_edu_high_val_label5"
+        Me.subeme_chi_edu_high_val_label5.Size = New System.Drawing.Size(100, 12)
+        Me.subeme_chi_edu_high_val_label5.TabIndex = 5
+        Me.subeme_chi_edu_high_val_label5.Text = "高校"
+        '
+        'subeme_chi_edu_mid_val_det_btn5
+        '
+        Me.subeme_chi_edu_mid_val_det_btn5.Location = New System.Drawing.Point(350, 18)
+        Me.subeme_chi_edu_mid_val_det_btn5.Name = "subeme_chi_edu_mid_val_det_btn5"
+        Me.subeme_chi_edu_mid_val_det_btn5.Size = New System.Drawing.Size(40, 21)
+        Me.subeme_chi_edu_mid_val_det_btn5.TabIndex = 6
+        Me.subeme_chi_edu_mid_val_det_btn5.Text = "詳細"
+        Me.subeme_chi_edu_mid_val_det_btn5.UseVisualStyleBackColor = True
+        '
+        'subeme_chi_edu_mid_val_label5
+        '
+        Me.subeme_chi_edu_mid_val_label5.AutoSize = True
+        Me.subeme_chi_edu_mid_val_label5.Location = New System.Drawing.Point(290, 3)
+        Me.subeme_chi_edu_mid_val_label5.Name = "subeme_chi_edu_mid_val_label5"
+        Me.subeme_chi_edu_mid_val_label5.Size = New System.Drawing.Size(100, 12)
+        Me.subeme_chi_edu_mid_val_label5.TabIndex = 7
+        Me.subeme_chi_edu_mid_val_label5.Text = "中学校"
+        '
+        'subeme_chi_edu_ele_val_det_btn5
+        '
+        Me.subeme_chi_edu_ele_val_det_btn5.Location = New System.Drawing.Point(240, 18)
+        Me.subeme_chi_edu_ele_val_det_btn5.Name = "subeme_chi_edu_ele_val_det_btn5"
+        Me.subeme_chi_edu_ele_val_det_btn5.Size = New System.Drawing.Size(40, 21)
+        Me.subeme_chi_edu_ele_val_det_btn5.TabIndex = 8
+        Me.subeme_chi_edu_ele_val_det_btn5.Text = "詳細"
+        Me.subeme_chi_edu_ele_val_det_btn5.UseVisualStyleBackColor = True
+        '
+        'subeme_chi_edu_ele_val_label5
+        '
+        Me.subeme_chi_edu_ele_val_label5.AutoSize = True
+        Me.subeme_chi_edu_ele_val_label5.Location = New System.Drawing.Point(180, 3)
+        Me.subeme_chi_edu_ele_val_label5.Name = "subeme_chi_edu_ele_val_label5"
+        Me.subeme_chi_edu_ele_val_label5.Size = New System.Drawing.Size(100, 12)
+        Me.subeme_chi_edu_ele_val_label5.TabIndex = 9
+        Me.subeme_chi_edu_ele_val_label5.Text = "小学校"
+        '
+        'subeme_chi_edu_kind_val_det_btn5
+        '
+        Me.subeme_chi_edu_kind_val_det_btn5.Location = New System.Drawing.Point(130, 18)
+        Me.subeme_chi_edu_kind_val_det_btn5.Name = "subeme_chi_edu_kind_val_det_btn5"
+        Me.subeme_chi_edu_kind_val_det_btn5.Size = New System.Drawing.Size(40, 21)
+        Me.subeme_chi_edu_kind_val_det_btn5.TabIndex = 10
+        Me.subeme_chi_edu_kind_val_det_btn5.Text = "詳細"
+        Me.subeme_chi_edu_kind_val_det_btn5.UseVisualStyleBackColor = True
+        '
+        'subeme_chi_edu_kind_val_label5
+        '
+        Me.subeme_chi_edu_kind_val_label5.AutoSize = True
+        Me.subeme_chi_edu_kind_val_label5.Location = New System.Drawing.Point(70, 3)
+        Me.subeme_chi_edu_kind_val_label5.Name = "subeme_chi_edu_kind_val_label5"
+        Me.subeme_chi_edu_kind_val_label5.Size = New System.Drawing.Size(100, 12)
+        Me.subeme_chi_edu_kind_val_label5.TabIndex = 11
+        Me.subeme_chi_edu_kind_val_label5.Text = "幼稚園"
+        '
+        'subeme_chi_edu_school_val_label5
+        '
+        Me.subeme_chi_edu_school_val_label5.AutoSize = True
+        Me.subeme_chi_edu_school_val_label5.Location = New System.Drawing.Point(5, 24)
+        Me.subeme_chi_edu_school_val_label5.Name = "subeme_chi_edu_school_val_label5"
+        Me.subeme_chi_edu_school_val_label5.Size = New System.Drawing.Size(60, 12)
+        Me.subeme_chi_edu_school_val_label5.TabIndex = 12
+        Me.subeme_chi_edu_school_val_label5.Text = "教育費"
+        '
+        'subeme_chi_edu_ele_school_val5
+        '
+        Me.subeme_chi_edu_ele_school_val5.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_5BindingSource, "ele_school_val", True))
+        Me.subeme_chi_edu_ele_school_val5.Location = New System.Drawing.Point(180, 19)
+        Me.subeme_chi_edu_ele_school_val5.Name = "subeme_chi_edu_ele_school_val5"
+        Me.subeme_chi_edu_ele_school_val5.Size = New System.Drawing.Size(58, 19)
+        Me.subeme_chi_edu_ele_school_val5.TabIndex = 13
+        '
+        'subeme_chi_edu_mid_school_val5
+        '
+        Me.subeme_chi_edu_mid_school_val5.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_5BindingSource, "mid_school_val", True))
+        Me.subeme_chi_edu_mid_school_val5.Location = New System.Drawing.Point(290, 19)
+        Me.subeme_chi_edu_mid_school_val5.Name = "subeme_chi_edu_mid_school_val5"
+        Me.subeme_chi_edu_mid_school_val5.Size = New System.Drawing.Size(58, 19)
+        Me.subeme_chi_edu_mid_school_val5.TabIndex = 14
+        '
+        'subeme_chi_edu_high_school_val5
+        '
+        Me.subeme_chi_edu_high_school_val5.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_5BindingSource, "high_school_val", True))
+        Me.subeme_chi_edu_high_school_val5.Location = New System.Drawing.Point(400, 19)
+        Me.subeme_chi_edu_high_school_val5.Name = "subeme_chi_edu_high_school_val5"
+        Me.subeme_chi_edu_high_school_val5.Size = New System.Drawing.Size(58, 19)
+        Me.subeme_chi_edu_high_school_val5.TabIndex = 15
+        '
+        'subeme_chi_edu_college_school_val5
+        '
+        Me.subeme_chi_edu_college_school_val5.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_5BindingSource, "univ_school_val", True))
+        Me.subeme_chi_edu_college_school_val5.Location = New System.Drawing.Point(510, 19)
+        Me.subeme_chi_edu_college_school_val5.Name = "subeme_chi_edu_college_school_val5"
+        Me.subeme_chi_edu_college_school_val5.Size = New System.Drawing.Size(58, 19)
+        Me.subeme_chi_edu_college_school_val5.TabIndex = 16
+        '
+        'subeme_chi_edu_school_test_val_btn5
+        '
+        Me.subeme_chi_edu_school_test_val_btn5.Location = New System.Drawing.Point(620, 17)
+        Me.subeme_chi_edu_school_test_val_btn5.Name = "subeme_chi_edu_school_test_val_btn5"
+        Me.subeme_chi_edu_school_test_val_btn5.Size = New System.Drawing.Size(100, 23)
+        Me.subeme_chi_edu_school_test_val_btn5.TabIndex = 17
+        Me.subeme_chi_edu_school_test_val_btn5.Text = "教育費参考資料"
+        Me.subeme_chi_edu_school_test_val_btn5.UseVisualStyleBackColor = True
+        '
+        'subeme_chi_edu_school_type_panel5
+        '
+        Me.subeme_chi_edu_school_type_panel5.Controls.Add(Me.subeme_chi_edu_area_mno5)
+        Me.subeme_chi_edu_school_type_panel5.Controls.Add(Me.subeme_chi_edu_area_label5)
+        Me.subeme_chi_edu_school_type_panel5.Controls.Add(Me.subeme_chi_edu_study_mno5)
+        Me.subeme_chi_edu_school_type_panel5.Controls.Add(Me.subeme_chi_edu_colleges_label5)
+        Me.subeme_chi_edu_school_type_panel5.Controls.Add(Me.subeme_chi_edu_college_mno5)
+        Me.subeme_chi_edu_school_type_panel5.Controls.Add(Me.subeme_chi_edu_high_school_mno5)
+        Me.subeme_chi_edu_school_type_panel5.Controls.Add(Me.subeme_chi_edu_mid_school_mno5)
+        Me.subeme_chi_edu_school_type_panel5.Controls.Add(Me.subeme_chi_edu_ele_school_mno5)
+        Me.subeme_chi_edu_school_type_panel5.Controls.Add(Me.subeme_chi_edu_kind_school_mno5)
+        Me.subeme_chi_edu_school_type_panel5.Controls.Add(Me.subeme_chi_edu_school_type_label5)
+        Me.subeme_chi_edu_school_type_panel5.Controls.Add(Me.subeme_chi_edu_college_label5)
+        Me.subeme_chi_edu_school_type_panel5.Controls.Add(Me.subeme_chi_edu_high_school_label5)
+        Me.subeme_chi_edu_school_type_panel5.Controls.Add(Me.subeme_chi_edu_mid_school_label5)
+        Me.subeme_chi_edu_school_type_panel5.Controls.Add(Me.subeme_chi_edu_ele_school_label5)
+        Me.subeme_chi_edu_school_type_panel5.Controls.Add(Me.subeme_chi_edu_kind_school_label5)
+        Me.subeme_chi_edu_school_type_panel5.Location = New System.Drawing.Point(3, 26)
+        Me.subeme_chi_edu_school_type_panel5.Name = "subeme_chi_edu_school_type_panel5"
+        Me.subeme_chi_edu_school_type_panel5.Size = New System.Drawing.Size(941, 46)
+        Me.subeme_chi_edu_school_type_panel5.TabIndex = 10
+        '
+        'subeme_chi_edu_area_mno5
+        '
+        Me.subeme_chi_edu_area_mno5.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl2_5BindingSource, "area_mno", True))
+        Me.subeme_chi_edu_area_mno5.DataSource = Me.Areamst42BindingSource
+        Me.subeme_chi_edu_area_mno5.DisplayMember = "area_name"
+        Me.subeme_chi_edu_area_mno5.FormattingEnabled = True
+        Me.subeme_chi_edu_area_mno5.Location = New System.Drawing.Point(730, 19)
+        Me.subeme_chi_edu_area_mno5.Name = "subeme_chi_edu_area_mno5"
+        Me.subeme_chi_edu_area_mno5.Size = New System.Drawing.Size(100, 20)
+        Me.subeme_chi_edu_area_mno5.TabIndex = 0
+        Me.subeme_chi_edu_area_mno5.ValueMember = "area_name"
+        '
+        'subeme_chi_edu_area_label5
+        '
+        Me.subeme_chi_edu_area_label5.AutoSize = True
+        Me.subeme_chi_edu_area_label5.Location = New System.Drawing.Point(730, 3)
+        Me.subeme_chi_edu_area_label5.Name = "subeme_chi_edu_area_label5"
+        Me.subeme_chi_edu_area_label5.Size = New System.Drawing.Size(100, 12)
+        Me.subeme_chi_edu_area_label5.TabIndex = 1
+        Me.subeme_chi_edu_area_label5.Text = "住まい"
+        '
+        'subeme_chi_edu_study_mno5
+        '
+        Me.subeme_chi_edu_study_mno5.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl2_5BindingSource, "study_mno", True))
+        Me.subeme_chi_edu_study_mno5.DataSource = Me.Studymst42BindingSource
+        Me.subeme_chi_edu_study_mno5.DisplayMember = "study_name"
+        Me.subeme_chi_edu_study_mno5.FormattingEnabled = True
+        Me.subeme_chi_edu_study_mno5.Location = New System.Drawing.Point(620, 19)
+        Me.subeme_chi_edu_study_mno5.Name = "subeme_chi_edu_study_mno5"
+        Me.subeme_chi_edu_study_mno5.Size = New System.Drawing.Size(100, 20)
+        Me.subeme_chi_edu_study_mno5.TabIndex = 2
+        Me.subeme_chi_edu_study_mno5.ValueMember = "study_name"
+        '
+        'subeme_chi_edu_colleges_label5
+        '
+        Me.subeme_chi_edu_colleges_label5.AutoSize = True
+        Me.subeme_chi_edu_colleges_label5.Location = New System.Drawing.Point(620, 3)
+        Me.subeme_chi_edu_colleges_label5.Name = "subeme_chi_edu_colleges_label5"
+        Me.subeme_chi_edu_colleges_label5.Size = New System.Drawing.Size(100, 12)
+        Me.subeme_chi_edu_colleges_label5.TabIndex = 3
+        Me.subeme_chi_edu_colleges_label5.Text = "学部"
+        '
+        'subeme_chi_edu_college_mno5
+        '
+        Me.subeme_chi_edu_college_mno5.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl2_5BindingSource, "collenge_mno", True))
+        Me.subeme_chi_edu_college_mno5.DataSource = Me.Collengemst42BindingSource
+        Me.subeme_chi_edu_college_mno5.DisplayMember = "collenge_name"
+        Me.subeme_chi_edu_college_mno5.FormattingEnabled = True
+        Me.subeme_chi_edu_college_mno5.Location = New System.Drawing.Point(510, 19)
+        Me.subeme_chi_edu_college_mno5.Name = "subeme_chi_edu_college_mno5"
+        Me.subeme_chi_edu_college_mno5.Size = New System.Drawing.Size(100, 20)
+        Me.subeme_chi_edu_college_mno5.TabIndex = 4
+        Me.subeme_chi_edu_college_mno5.ValueMember = "collenge_name"
+        '
+        'subeme_chi_edu_high_school_mno5
+        '
+        Me.subeme_chi_edu_high_school_mno5.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl2_5BindingSource, "high_school_mno", True))
+        Me.subeme_chi_edu_high_school_mno5.DataSource = Me.Schoolmstse4BindingSource
+        Me.subeme_chi_edu_high_school_mno5.DisplayMember = "school_name"
+        Me.subeme_chi_edu_high_school_mno5.FormattingEnabled = True
+        Me.subeme_chi_edu_high_school_mno5.Location = New System.Drawing.Point(400, 19)
+        Me.subeme_chi_edu_high_school_mno5.Name = "subeme_chi_edu_high_school_mno5"
+        Me.subeme_chi_edu_high_school_mno5.Size = New System.Drawing.Size(100, 20)
+        Me.subeme_chi_edu_high_school_mno5.TabIndex = 5
+        Me.subeme_chi_edu_high_school_mno5.ValueMember = "school_name"
+        '
+        'subeme_chi_edu_mid_school_mno5
+        '
+        Me.subeme_chi_edu_mid_school_mno5.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl2_5BindingSource, "mid_school_mno", True))
+        Me.subeme_chi_edu_mid_school_mno5.DataSource = Me.Schoolmstse41BindingSource
+        Me.subeme_chi_edu_mid_school_mno5.DisplayMember = "school_name"
+        Me.subeme_chi_edu_mid_school_mno5.FormattingEnabled = True
+        Me.subeme_chi_edu_mid_school_mno5.Location = New System.Drawing.Point(290, 19)
+        Me.subeme_chi_edu_mid_school_mno5.Name = "subeme_chi_edu_mid_school_mno5"
+        Me.subeme_chi_edu_mid_school_mno5.Size = New System.Drawing.Size(100, 20)
+        Me.subeme_chi_edu_mid_school_mno5.TabIndex = 6
+        Me.subeme_chi_edu_mid_school_mno5.ValueMember = "school_name"
+        '
+        'subeme_chi_edu_ele_school_mno5
+        '
+        Me.subeme_chi_edu_ele_school_mno5.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl2_5BindingSource, "ele_school_mno", True))
+        Me.subeme_chi_edu_ele_school_mno5.DataSource = Me.Schoolmstse42BindingSource
+        Me.subeme_chi_edu_ele_school_mno5.DisplayMember = "school_name"
+        Me.subeme_chi_edu_ele_school_mno5.FormattingEnabled = True
+        Me.subeme_chi_edu_ele_school_mno5.Location = New System.Drawing.Point(180, 19)
+        Me.subeme_chi_edu_ele_school_mno5.Name = "subeme_chi_edu_ele_school_mno5"
+        Me.subeme_chi_edu_ele_school_mno5.Size = New System.Drawing.Size(100, 20)
+        Me.subeme_chi_edu_ele_school_mno5.TabIndex = 7
+        Me.subeme_chi_edu_ele_school_mno5.ValueMember = "school_name"
+        '
+        'subeme_chi_edu_kind_school_mno5
+        '
+        Me.subeme_chi_edu_kind_school_mno5.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl2_5BindingSource, "kind_school_mno", True))
+        Me.subeme_chi_edu_kind_school_mno5.DataSource = Me.Schoolmstse43BindingSource
+        Me.subeme_chi_edu_kind_school_mno5.DisplayMember = "school_name"
+        Me.subeme_chi_edu_kind_school_mno5.FormattingEnabled = True
+        Me.subeme_chi_edu_kind_school_mno5.Location = New System.Drawing.Point(70, 19)
+        Me.subeme_chi_edu_kind_school_mno5.Name = "subeme_chi_edu_kind_school_mno5"
+        Me.subeme_chi_edu_kind_school_mno5.Size = New System.Drawing.Size(100, 20)
+        Me.subeme_chi_edu_kind_school_mno5.TabIndex = 8
+        Me.subeme_chi_edu_kind_school_mno5.ValueMember = "school_name"
+        '
+        'subeme_chi_edu_school_type_label5
+        '
+        Me.subeme_chi_edu_school_type_label5.AutoSize = True
+        Me.subeme_chi_edu_school_type_label5.Location = New System.Drawing.Point(5, 24)
+        Me.subeme_chi_edu_school_type_label5.Name = "subeme_chi_edu_school_type_label5"
+        Me.subeme_chi_edu_school_type_label5.Size = New System.Drawing.Size(60, 12)
+        Me.subeme_chi_edu_school_type_label5.TabIndex = 9
+        Me.subeme_chi_edu_school_type_label5.Text = "学校種別"
+        '
+        'subeme_chi_edu_college_label5
+        '
+        Me.subeme_chi_edu_college_label5.AutoSize = True
+        Me.subeme_chi_edu_college_label5.Location = New System.Drawing.Point(510, 3)
+        Me.subeme_chi_edu_college_label5.Name = "subeme_chi_edu_college_label5"
+        Me.subeme_chi_edu_college_label5.Size = New System.Drawing.Size(100, 12)
+        Me.subeme_chi_edu_college_label5.TabIndex = 10
+        Me.subeme_chi_edu_college_label5.Text = "大学"
+        '
+        'subeme_chi_edu_high_school_label5
+        '
+        Me.subeme_chi_edu_high_school_label5.AutoSize = True
+        Me.subeme_chi_edu_high_school_label5.Location = New System.Drawing.Point(400, 3)
+        Me.subeme_chi_edu_high_school_label5.Name = "subeme_chi_edu_high_school_label5"
+        Me.subeme_chi_edu_high_school_label5.Size = New System.Drawing.Size(100, 12)
+        Me.subeme_chi_edu_high_school_label5.TabIndex = 11
+        Me.subeme_chi_edu_high_school_label5.Text = "高校"
+        '
+        'subeme_chi_edu_mid_school_label5
+        '
+        Me.subeme_chi_edu_mid_school_label5.AutoSize = True
+        Me.subeme_chi_edu_mid_school_label5.Location = New System.Drawing.Point(290, 3)
+        Me.subeme_chi_edu_mid_school_label5.Name = "subeme_chi_edu_mid_school_label5"
+        Me.subeme_chi_edu_mid_school_label5.Size = New System.Drawing.Size(100, 12)
+        Me.subeme_chi_edu_mid_school_label5.TabIndex = 12
+        Me.subeme_chi_edu_mid_school_label5.Text = "中学校"
+        '
+        'subeme_chi_edu_ele_school_label5
+        '
+        Me.subeme_chi_edu_ele_school_label5.AutoSize = True
+        Me.subeme_chi_edu_ele_school_label5.Location = New System.Drawing.Point(180, 3)
+        Me.subeme_chi_edu_ele_school_label5.Name = "subeme_chi_edu_ele_school_label5"
+        Me.subeme_chi_edu_ele_school_label5.Size = New System.Drawing.Size(100, 12)
+        Me.subeme_chi_edu_ele_school_label5.TabIndex = 13
+        Me.subeme_chi_edu_ele_school_label5.Text = "小学校"
+        '
+        'subeme_chi_edu_kind_school_label5
+        '
+        Me.subeme_chi_edu_kind_school_label5.AutoSize = True
+        Me.subeme_chi_edu_kind_school_label5.Location = New System.Drawing.Point(70, 3)
+        Me.subeme_chi_edu_kind_school_label5.Name = "subeme_chi_edu_kind_school_label5"
+        Me.subeme_chi_edu_kind_school_label5.Size = New System.Drawing.Size(100, 12)
+        Me.subeme_chi_edu_kind_school_label5.TabIndex = 14
+        Me.subeme_chi_edu_kind_school_label5.Text = "幼稚園"
+        '
+        'subeme_chi_edu_all_val_panel5
+        '
+        Me.subeme_chi_edu_all_val_panel5.Controls.Add(Me.subeme_chi_edu_all_vals_label5)
+        Me.subeme_chi_edu_all_val_panel5.Controls.Add(Me.subeme_chi_edu_all_val_label5)
+        Me.subeme_chi_edu_all_val_panel5.Controls.Add(Me.subeme_chi_edu_all_upval_label5)
+        Me.subeme_chi_edu_all_val_panel5.Location = New System.Drawing.Point(851, 74)
+        Me.subeme_chi_edu_all_val_panel5.Name = "subeme_chi_edu_all_val_panel5"
+        Me.subeme_chi_edu_all_val_panel5.Size = New System.Drawing.Size(91, 46)
+        Me.subeme_chi_edu_all_val_panel5.TabIndex = 11
+        '
+        'subeme_chi_edu_all_vals_label5
+        '
+        Me.subeme_chi_edu_all_vals_label5.AutoSize = True
+        Me.subeme_chi_edu_all_vals_label5.Location = New System.Drawing.Point(3, 3)
+        Me.subeme_chi_edu_all_vals_label5.Name = "subeme_chi_edu_all_vals_label5"
+        Me.subeme_chi_edu_all_vals_label5.Size = New System.Drawing.Size(60, 12)
+        Me.subeme_chi_edu_all_vals_label5.TabIndex = 0
+        Me.subeme_chi_edu_all_vals_label5.Text = "合計金額"
+        '
+        'subeme_chi_edu_all_val_label5
+        '
+        Me.subeme_chi_edu_all_val_label5.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_5BindingSource, "all_val", True))
+        Me.subeme_chi_edu_all_val_label5.Location = New System.Drawing.Point(3, 17)
+        Me.subeme_chi_edu_all_val_label5.Name = "subeme_chi_edu_all_val_label5"
+        Me.subeme_chi_edu_all_val_label5.Size = New System.Drawing.Size(80, 12)
+        Me.subeme_chi_edu_all_val_label5.TabIndex = 1
+        '
+        'subeme_chi_edu_all_upval_label5
+        '
+        Me.subeme_chi_edu_all_upval_label5.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_5BindingSource, "upall_val", True))
+        Me.subeme_chi_edu_all_upval_label5.Location = New System.Drawing.Point(3, 30)
+        Me.subeme_chi_edu_all_upval_label5.Name = "subeme_chi_edu_all_upval_label5"
+        Me.subeme_chi_edu_all_upval_label5.Size = New System.Drawing.Size(80, 12)
+        Me.subeme_chi_edu_all_upval_label5.TabIndex = 2
+        '
+        'subeme_chi_edu6
+        '
+        Me.subeme_chi_edu6.Controls.Add(Me.subeme_chi_edu_grade_label6)
+        Me.subeme_chi_edu6.Controls.Add(Me.subeme_chi_edu_year_label6)
+        Me.subeme_chi_edu6.Controls.Add(Me.subeme_chi_edu_year_text6)
+        Me.subeme_chi_edu6.Controls.Add(Me.subeme_chi_edu_status_label6)
+        Me.subeme_chi_edu6.Controls.Add(Me.subeme_chi_edu_status_combo6)
+        Me.subeme_chi_edu6.Controls.Add(Me.subeme_chi_edu_fs_age_label6)
+        Me.subeme_chi_edu6.Controls.Add(Me.subeme_chi_edu_age_label6)
+        Me.subeme_chi_edu6.Controls.Add(Me.subeme_chi_edu_fsno_label6)
+        Me.subeme_chi_edu6.Controls.Add(Me.subeme_chi_edu_fsno_text6)
+        Me.subeme_chi_edu6.Controls.Add(Me.subeme_chi_edu_school_val_panel6)
+        Me.subeme_chi_edu6.Controls.Add(Me.subeme_chi_edu_school_type_panel6)
+        Me.subeme_chi_edu6.Controls.Add(Me.subeme_chi_edu_all_val_panel6)
+        Me.subeme_chi_edu6.Dock = System.Windows.Forms.DockStyle.Top
+        Me.subeme_chi_edu6.Location = New System.Drawing.Point(6, 678)
+        Me.subeme_chi_edu6.Name = "subeme_chi_edu6"
+        Me.subeme_chi_edu6.Size = New System.Drawing.Size(951, 124)
+        Me.subeme_chi_edu6.TabIndex = 7
+        '
+        'subeme_chi_edu_grade_label6
+        '
+        Me.subeme_chi_edu_grade_label6.AutoSize = True
+        Me.subeme_chi_edu_grade_label6.Location = New System.Drawing.Point(413, 8)
+        Me.subeme_chi_edu_grade_label6.Name = "subeme_chi_edu_grade_label6"
+        Me.subeme_chi_edu_grade_label6.Size = New System.Drawing.Size(30, 12)
+        Me.subeme_chi_edu_grade_label6.TabIndex = 0
+        Me.subeme_chi_edu_grade_label6.Text = "年生"
+        '
+        'subeme_chi_edu_year_label6
+        '
+        Me.subeme_chi_edu_year_label6.AutoSize = True
+        Me.subeme_chi_edu_year_label6.Location = New System.Drawing.Point(351, 8)
+        Me.subeme_chi_edu_year_label6.Name = "subeme_chi_edu_year_label6"
+        Me.subeme_chi_edu_year_label6.Size = New System.Drawing.Size(30, 12)
+        Me.subeme_chi_edu_year_label6.TabIndex = 1
+        Me.subeme_chi_edu_year_label6.Text = "学年"
+        '
+        'subeme_chi_edu_year_text6
+        '
+        Me.subeme_chi_edu_year_text6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_6BindingSource, "sch_status_grade", True))
+        Me.subeme_chi_edu_year_text6.Location = New System.Drawing.Point(387, 8)
+        Me.subeme_chi_edu_year_text6.Name = "subeme_chi_edu_year_text6"
+        Me.subeme_chi_edu_year_text6.Size = New System.Drawing.Size(20, 12)
+        Me.subeme_chi_edu_year_text6.TabIndex = 2
+        '
+        'subeme_chi_edu_status_label6
+        '
+        Me.subeme_chi_edu_status_label6.AutoSize = True
+        Me.subeme_chi_edu_status_label6.Location = New System.Drawing.Point(229, 8)
+        Me.subeme_chi_edu_status_label6.Name = "subeme_chi_edu_status_label6"
+        Me.subeme_chi_edu_status_label6.Size = New System.Drawing.Size(50, 12)
+        Me.subeme_chi_edu_status_label6.TabIndex = 3
+        Me.subeme_chi_edu_status_label6.Text = "就学状況"
+        '
+        'subeme_chi_edu_status_combo6
+        '
+        Me.subeme_chi_edu_status_combo6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_6BindingSource, "sch_status_mno", True))
+        Me.subeme_chi_edu_status_combo6.Location = New System.Drawing.Point(285, 8)
+        Me.subeme_chi_edu_status_combo6.Name = "subeme_chi_edu_status_combo6"
+        Me.subeme_chi_edu_status_combo6.Size = New System.Drawing.Size(60, 12)
+        Me.subeme_chi_edu_status_combo6.TabIndex = 4
+        '
+        'subeme_chi_edu_fs_age_label6
+        '
+        Me.subeme_chi_edu_fs_age_label6.AutoSize = True
+        Me.subeme_chi_edu_fs_age_label6.Location = New System.Drawing.Point(183, 8)
+        Me.subeme_chi_edu_fs_age_label6.Name = "subeme_chi_edu_fs_age_label6"
+        Me.subeme_chi_edu_fs_age_label6.Size = New System.Drawing.Size(40, 12)
+        Me.subeme_chi_edu_fs_age_label6.TabIndex = 5
+        '
+        'subeme_chi_edu_age_label6
+        '
+        Me.subeme_chi_edu_age_label6.AutoSize = True
+        Me.subeme_chi_edu_age_label6.Location = New System.Drawing.Point(147, 8)
+        Me.subeme_chi_edu_age_label6.Name = "subeme_chi_edu_age_label6"
+        Me.subeme_chi_edu_age_label6.Size = New System.Drawing.Size(30, 12)
+        Me.subeme_chi_edu_age_label6.TabIndex = 6
+        Me.subeme_chi_edu_age_label6.Text = "年齢"
+        '
+        'subeme_chi_edu_fsno_label6
+        '
+        Me.subeme_chi_edu_fsno_label6.AutoSize = True
+        Me.subeme_chi_edu_fsno_label6.Location = New System.Drawing.Point(5, 8)
+        Me.subeme_chi_edu_fsno_label6.Name = "subeme_chi_edu_fsno_label6"
+        Me.subeme_chi_edu_fsno_label6.Size = New System.Drawing.Size(40, 12)
+        Me.subeme_chi_edu_fsno_label6.TabIndex = 7
+        Me.subeme_chi_edu_fsno_label6.Text = "お子様"
+        '
+        'subeme_chi_edu_fsno_text6
+        '
+        Me.subeme_chi_edu_fsno_text6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_6BindingSource, "child_edu_fs_no", True))
+        Me.subeme_chi_edu_fsno_text6.Location = New System.Drawing.Point(51, 8)
+        Me.subeme_chi_edu_fsno_text6.Name = "subeme_chi_edu_fsno_text6"
+        Me.subeme_chi_edu_fsno_text6.Size = New System.Drawing.Size(90, 12)
+        Me.subeme_chi_edu_fsno_text6.TabIndex = 8
+        '
+        'subeme_chi_edu_school_val_panel6
+        '
+        Me.subeme_chi_edu_school_val_panel6.Controls.Add(Me.subeme_chi_edu_kind_school_val6)
+        Me.subeme_chi_edu_school_val_panel6.Controls.Add(Me.subeme_chi_edu_colleges_val_label6)
+        Me.subeme_chi_edu_school_val_panel6.Controls.Add(Me.subeme_chi_edu_college_val_det_btn6)
+        Me.subeme_chi_edu_school_val_panel6.Controls.Add(Me.subeme_chi_edu_college_val_label6)
+        Me.subeme_chi_edu_school_val_panel6.Controls.Add(Me.subeme_chi_edu_high_val_det_btn6)
+        Me.subeme_chi_edu_school_val_panel6.Controls.Add(Me.subeme_chi_edu_high_val_label6)
+        Me.subeme_chi_edu_school_val_panel6.Controls.Add(Me.subeme_chi_edu_mid_val_det_btn6)
+        Me.subeme_chi_edu_school_val_panel6.Controls.Add(Me.subeme_chi_edu_mid_val_label6)
+        Me.subeme_chi_edu_school_val_panel6.Controls.Add(Me.subeme_chi_edu_ele_val_det_btn6)
+        Me.subeme_chi_edu_school_val_panel6.Controls.Add(Me.subeme_chi_edu_ele_val_label6)
+        Me.subeme_chi_edu_school_val_panel6.Controls.Add(Me.subeme_chi_edu_kind_val_det_btn6)
+        Me.subeme_chi_edu_school_val_panel6.Controls.Add(Me.subeme_chi_edu_kind_val_label6)
+        Me.subeme_chi_edu_school_val_panel6.Controls.Add(Me.subeme_chi_edu_school_val_label6)
+        Me.subeme_chi_edu_school_val_panel6.Controls.Add(Me.subeme_chi_edu_ele_school_val6)
+        Me.subeme_chi_edu_school_val_panel6.Controls.Add(Me.subeme_chi_edu_mid_school_val6)
+        Me.subeme_chi_edu_school_val_panel6.Controls.Add(Me.subeme_chi_edu_high_school_val6)
+        Me.subeme_chi_edu_school_val_panel6.Controls.Add(Me.subeme_chi_edu_college_school_val6)
+        Me.subeme_chi_edu_school_val_panel6.Controls.Add(Me.subeme_chi_edu_school_test_val_btn6)
+        Me.subeme_chi_edu_school_val_panel6.Location = New System.Drawing.Point(3, 74)
+        Me.subeme_chi_edu_school_val_panel6.Name = "subeme_chi_edu_school_val_panel6"
+        Me.subeme_chi_edu_school_val_panel6.Size = New System.Drawing.Size(845, 46)
+        Me.subeme_chi_edu_school_val_panel6.TabIndex = 9
+        '
+        'subeme_chi_edu_kind_school_val6
+        '
+        Me.subeme_chi_edu_kind_school_val6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_6BindingSource, "kind_school_val", True))
+        Me.subeme_chi_edu_kind_school_val6.Location = New System.Drawing.Point(70, 19)
+        Me.subeme_chi_edu_kind_school_val6.Name = "subeme_chi_edu_kind_school_val6"
+        Me.subeme_chi_edu_kind_school_val6.Size = New System.Drawing.Size(58, 19)
+        Me.subeme_chi_edu_kind_school_val6.TabIndex = 0
+        '
+        'subeme_chi_edu_colleges_val_label6
+        '
+        Me.subeme_chi_edu_colleges_val_label6.AutoSize = True
+        Me.subeme_chi_edu_colleges_val_label6.Location = New System.Drawing.Point(620, 3)
+        Me.subeme_chi_edu_colleges_val_label6.Name = "subeme_chi_edu_colleges_val_label6"
+        Me.subeme_chi_edu_colleges_val_label6.Size = New System.Drawing.Size(100, 12)
+        Me.subeme_chi_edu_colleges_val_label6.TabIndex = 1
+        Me.subeme_chi_edu_colleges_val_label6.Text = "大学等"
+        '
+        'subeme_chi_edu_college_val_det_btn6
+        '
+        Me.subeme_chi_edu_college_val_det_btn6.Location = New System.Drawing.Point(570, 18)
+        Me.subeme_chi_edu_college_val_det_btn6.Name = "subeme_chi_edu_college_val_det_btn6"
+        Me.subeme_chi_edu_college_val_det_btn6.Size = New System.Drawing.Size(40, 21)
+        Me.subeme_chi_edu_college_val_det_btn6.TabIndex = 2
+        Me.subeme_chi_edu_college_val_det_btn6.Text = "詳細"
+        Me.subeme_chi_edu_college_val_det_btn6.UseVisualStyleBackColor = True
+        '
+        'subeme_chi_edu_college_val_label6
+        '
+        Me.subeme_chi_edu_college_val_label6.AutoSize = True
+        Me.subeme_chi_edu_college_val_label6.Location = New System.Drawing.Point(510, 3)
+        Me.subeme_chi_edu_college_val_label6.Name = "subeme_chi_edu_college_val_label6"
+        Me.subeme_chi_edu_college_val_label6.Size = New System.Drawing.Size(100, 12)
+        Me.subeme_chi_edu_college_val_label6.TabIndex = 3
+        Me.subeme_chi_edu_college_val_label6.Text = "大学"
+        '
+        'subeme_chi_edu_high_val_det_btn6
+        '
+        Me.subeme_chi_edu_high_val_det_btn6.Location = New System.Drawing.Point(460, 18)
+        Me.subeme_chi_edu_high_val_det_btn6.Name = "subeme_chi_edu_high_val_det_btn6"
+        Me.subeme_chi_edu_high_val_det_btn6.Size = New System.Drawing.Size(40, 21)
+        Me.subeme_chi_edu_high_val_det_btn6.TabIndex = 4
+        Me.subeme_chi_edu_high_val_det_btn6.Text = "詳細"
+        Me.subeme_chi_edu_high_val_det_btn6.UseVisualStyleBackColor = True
+        '
+        'subeme_chi_edu_high_val_label6
+        '
+        Me.subeme_chi_edu_high_val_label6.AutoSize = True
+        Me.subeme_chi_edu_high_val_label6.Location = New System.Drawing.Point(400, 3)
+        Me.subeme_chi_edu_high_val_label6.Name = "subeme_chi_edu_high_val_label6"
+        Me.subeme_chi_edu_high_val_label6.Size = New System.Drawing.Size(100, 12)
+        Me.subeme_chi_edu_high_val_label6.TabIndex = 5
+        Me.subeme_chi_edu_high_val_label6.Text = "高校"
+        '
+        'subeme_chi_edu_mid_val_det_btn6
+        '
+        Me.subeme_chi_edu_mid_val_det_btn6.Location = New System.Drawing.Point(350, 18)
+        Me.subeme_chi_edu_mid_val_det_btn6.Name = "subeme_chi_edu_mid_val_det_btn6"
+        Me.subeme_chi_edu_mid_val_det_btn6.Size = New System.Drawing.Size(40, 21)
+        Me.subeme_chi_edu_mid_val_det_btn6.TabIndex = 6
+        Me.subeme_chi_edu_mid_val_det_btn6.Text = "詳細"
+        Me.subeme_chi_edu_mid_val_det_btn6.UseVisualStyleBackColor = True
+        '
+        'subeme_chi_edu_mid_val_label6
+        '
+        Me.subeme_chi_edu_mid_val_label6.AutoSize = True
+        Me.subeme_chi_edu_mid_val_label6.Location = New System.Drawing.Point(290, 3)
+        Me.subeme_chi_edu_mid_val_label6.Name = "subeme_chi_edu_mid_val_label6"
+        Me.subeme_chi_edu_mid_val_label6.Size = New System.Drawing.Size(100, 12)
+        Me.subeme_chi_edu_mid_val_label6.TabIndex = 7
+        Me.subeme_chi_edu_mid_val_label6.Text = "中学校"
+        '
+        'subeme_chi_edu_ele_val_det_btn6
+        '
+        Me.subeme_chi_edu_ele_val_det_btn6.Location = New System.Drawing.Point(240, 18)
+        Me.subeme_chi_edu_ele_val_det_btn6.Name = "subeme_chi_edu_ele_val_det_btn6"
+        Me.subeme_chi_edu_ele_val_det_btn6.Size = New System.Drawing.Size(40, 21)
+        Me.subeme_chi_edu_ele_val_det_btn6.TabIndex = 8
+        Me.subeme_chi_edu_ele_val_det_btn6.Text = "詳細"
+        Me.subeme_chi_edu_ele_val_det_btn6.UseVisualStyleBackColor = True
+        '
+        'subeme_chi_edu_ele_val_label6
+        '
+        Me.subeme_chi_edu_ele_val_label6.AutoSize = True
+        Me.subeme_chi_edu_ele_val_label6.Location = New System.Drawing.Point(180, 3)
+        Me.subeme_chi_edu_ele_val_label6.Name = "subeme_chi_edu_ele_val_label6"
+        Me.subeme_chi_edu_ele_val_label6.Size = New System.Drawing.Size(100, 12)
+        Me.subeme_chi_edu_ele_val_label6.TabIndex = 9
+        Me.subeme_chi_edu_ele_val_label6.Text = "小学校"
+        '
+        'subeme_chi_edu_kind_val_det_btn6
+        '
+        Me.subeme_chi_edu_kind_val_det_btn6.Location = New System.Drawing.Point(130, 18)
+        Me.subeme_chi_edu_kind_val_det_btn6.Name = "subeme_chi_edu_kind_val_det_btn6"
+        Me.subeme_chi_edu_kind_val_det_btn6.Size = New System.Drawing.Size(40, 21)
+        Me.subeme_chi_edu_kind_val_det_btn6.TabIndex = 10
+        Me.subeme_chi_edu_kind_val_det_btn6.Text = "詳細"
+        Me.subeme_chi_edu_kind_val_det_btn6.UseVisualStyleBackColor = True
+        '
+        'subeme_chi_edu_kind_val_label6
+        '
+        Me.subeme_chi_edu_kind_val_label6.AutoSize = True
+        Me.subeme_chi_edu_kind_val_label6.Location = New System.Drawing.Point(70, 3)
+        Me.subeme_chi_edu_kind_val_label6.Name = "subeme_chi_edu_kind_val_label6"
+        Me.subeme_chi_edu_kind_val_label6.Size = New System.Drawing.Size(100, 12)
+        Me.subeme_chi_edu_kind_val_label6.TabIndex = 11
+        Me.subeme_chi_edu_kind_val_label6.Text = "幼稚園"
+        '
+        'subeme_chi_edu_school_val_label6
+        '
+        Me.subeme_chi_edu_school_val_label6.AutoSize = True
+        Me.subeme_chi_edu_school_val_label6.Location = New System.Drawing.Point(5, 24)
+        Me.subeme_chi_edu_school_val_label6.Name = "subeme_chi_edu_school_val_label6"
+        Me.subeme_chi_edu_school_val_label6.Size = New System.Drawing.Size(60, 12)
+        Me.subeme_chi_edu_school_val_label6.TabIndex = 12
+        Me.subeme_chi_edu_school_val_label6.Text = "教育費"
+        '
+        'subeme_chi_edu_ele_school_val6
+        '
+        Me.subeme_chi_edu_ele_school_val6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_6BindingSource, "ele_school_val", True))
+        Me.subeme_chi_edu_ele_school_val6.Location = New System.Drawing.Point(180, 19)
+        Me.subeme_chi_edu_ele_school_val6.Name = "subeme_chi_edu_ele_school_val6"
+        Me.subeme_chi_edu_ele_school_val6.Size = New System.Drawing.Size(58, 19)
+        Me.subeme_chi_edu_ele_school_val6.TabIndex = 13
+        '
+        'subeme_chi_edu_mid_school_val6
+        '
+        Me.subeme_chi_edu_mid_school_val6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_6BindingSource, "mid_school_val", True))
+        Me.subeme_chi_edu_mid_school_val6.Location = New System.Drawing.Point(290, 19)
+        Me.subeme_chi_edu_mid_school_val6.Name = "subeme_chi_edu_mid_school_val6"
+        Me.subeme_chi_edu_mid_school_val6.Size = New System.Drawing.Size(58, 19)
+        Me.subeme_chi_edu_mid_school_val6.TabIndex = 14
+        '
+        'subeme_chi_edu_high_school_val6
+        '
+        Me.subeme_chi_edu_high_school_val6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_6BindingSource, "high_school_val", True))
+        Me.subeme_chi_edu_high_school_val6.Location = New System.Drawing.Point(400, 19)
+        Me.subeme_chi_edu_high_school_val6.Name = "subeme_chi_edu_high_school_val6"
+        Me.subeme_chi_edu_high_school_val6.Size = New System.Drawing.Size(58, 19)
+        Me.subeme_chi_edu_high_school_val6.TabIndex = 15
+        '
+        'subeme_chi_edu_college_school_val6
+        '
+        Me.subeme_chi_edu_college_school_val6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_6BindingSource, "univ_school_val", True))
+        Me.subeme_chi_edu_college_school_val6.Location = New System.Drawing.Point(510, 19)
+        Me.subeme_chi_edu_college_school_val6.Name = "subeme_chi_edu_college_school_val6"
+        Me.subeme_chi_edu_college_school_val6.Size = New System.Drawing.Size(58, 19)
+        Me.subeme_chi_edu_college_school_val6.TabIndex = 16
+        '
+        'subeme_chi_edu_school_test_val_btn6
+        '
+        Me.subeme_chi_edu_school_test_val_btn6.Location = New System.Drawing.Point(620, 17)
+        Me.subeme_chi_edu_school_test_val_btn6.Name = "subeme_chi_edu_school_test_val_btn6"
+        Me.subeme_chi_edu_school_test_val_btn6.Size = New System.Drawing.Size(100, 23)
+        Me.subeme_chi_edu_school_test_val_btn6.TabIndex = 17
+        Me.subeme_chi_edu_school_test_val_btn6.Text = "教育費参考資料"
+        Me.subeme_chi_edu_school_test_val_btn6.UseVisualStyleBackColor = True
+        '
+        'subeme_chi_edu_school_type_panel6
+        '
+        Me.subeme_chi_edu_school_type_panel6.Controls.Add(Me.subeme_chi_edu_area_mno6)
+        Me.subeme_chi_edu_school_type_panel6.Controls.Add(Me.subeme_chi_edu_area_label6)
+        Me.subeme_chi_edu_school_type_panel6.Controls.Add(Me.subeme_chi_edu_study_mno6)
+        Me.subeme_chi_edu_school_type_panel6.Controls.Add(Me.subeme_chi_edu_colleges_label6)
+        Me.subeme_chi_edu_school_type_panel6.Controls.Add(Me.subeme_chi_edu_college_mno6)
+        Me.subeme_chi_edu_school_type_panel6.Controls.Add(Me.subeme_chi_edu_high_school_mno6)
+        Me.subeme_chi_edu_school_type_panel6.Controls.Add(Me.subeme_chi_edu_mid_school_mno6)
+        Me.subeme_chi_edu_school_type_panel6.Controls.Add(Me.subeme_chi_edu_ele_school_mno6)
+        Me.subeme_chi_edu_school_type_panel6.Controls.Add(Me.subeme_chi_edu_kind_school_mno6)
+        Me.subeme_chi_edu_school_type_panel6.Controls.Add(Me.subeme_chi_edu_school_type_label6)
+        Me.subeme_chi_edu_school_type_panel6.Controls.Add(Me.subeme_chi_edu_college_label6)
+        Me.subeme_chi_edu_school_type_panel6.Controls.Add(Me.subeme_chi_edu_high_school_label6)
+        Me.subeme_chi_edu_school_type_panel6.Controls.Add(Me.subeme_chi_edu_mid_school_label6)
+        Me.subeme_chi_edu_school_type_panel6.Controls.Add(Me.subeme_chi_edu_ele_school_label6)
+        Me.subeme_chi_edu_school_type_panel6.Controls.Add(Me.subeme_chi_edu_kind_school_label6)
+        Me.subeme_chi_edu_school_type_panel6.Location = New System.Drawing.Point(3, 26)
+        Me.subeme_chi_edu_school_type_panel6.Name = "subeme_chi_edu_school_type_panel6"
+        Me.subeme_chi_edu_school_type_panel6.Size = New System.Drawing.Size(941, 46)
+        Me.subeme_chi_edu_school_type_panel6.TabIndex = 10
+        '
+        'subeme_chi_edu_area_mno6
+        '
+        Me.subeme_chi_edu_area_mno6.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl2_6BindingSource, "area_mno", True))
+        Me.subeme_chi_edu_area_mno6.DataSource = Me.Areamst52BindingSource
+        Me.subeme_chi_edu_area_mno6.DisplayMember = "area_name"
+        Me.subeme_chi_edu_area_mno6.FormattingEnabled = True
+        Me.subeme_chi_edu_area_mno6.Location = New System.Drawing.Point(730, 19)
+        Me.subeme_chi_edu_area_mno6.Name = "subeme_chi_edu_area_mno6"
+        Me.subeme_chi_edu_area_mno6.Size = New System.Drawing.Size(100, 20)
+        Me.subeme_chi_edu_area_mno6.TabIndex = 0
+        Me.subeme_chi_edu_area_mno6.ValueMember = "area_name"
+        '
+        'subeme_chi_edu_area_label6
+        '
+        Me.subeme_chi_edu_area_label6.AutoSize = True
+        Me.subeme_chi_edu_area_label6.Location = New System.Drawing.Point(730, 3)
+        Me.subeme_chi_edu_area_label6.Name = "subeme_chi_edu_area_label6"
+        Me.subeme_chi_edu_area_label6.Size = New System.Drawing.Size(100, 12)
+        Me.subeme_chi_edu_area_label6.TabIndex = 1
+        Me.subeme_chi_edu_area_label6.Text = "住まい"
+        '
+        'subeme_chi_edu_study_mno6
+        '
+        Me.subeme_chi_edu_study_mno6.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl2_6BindingSource, "study_mno", True))
+        Me.subeme_chi_edu_study_mno6.DataSource = Me.Studymst52BindingSource
+        Me.subeme_chi_edu_study_mno6.DisplayMember = "study_name"
+        Me.subeme_chi_edu_study_mno6.FormattingEnabled = True
+        Me.subeme_chi_edu_study_mno6.Location = New System.Drawing.Point(620, 19)
+        Me.subeme_chi_edu_study_mno6.Name = "subeme_chi_edu_study_mno6"
+        Me.subeme_chi_edu_study_mno6.Size = New System.Drawing.Size(100, 20)
+        Me.subeme_chi_edu_study_mno6.TabIndex = 2
+        Me.subeme_chi_edu_study_mno6.ValueMember = "study_name"
+        '
+        'subeme_chi_edu_colleges_label6
+        '
+        Me.subeme_chi_edu_colleges_label6.AutoSize = True
+        Me.subeme_chi_edu_colleges_label6.Location = New System.Drawing.Point(620, 3)
+        Me.subeme_chi_edu_colleges_label6.Name = "subeme_chi_edu_colleges_label6"
+        Me.subeme_chi_edu_colleges_label6.Size = New System.Drawing.Size(100, 12)
+        Me.subeme_chi_edu_colleges_label6.TabIndex = 3
+        Me.subeme_chi_edu_colleges_label6.Text = "学部"
+        '
+        'subeme_chi_edu_college_mno6
+        '
+        Me.subeme_chi_edu_college_mno6.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl2_6BindingSource, "collenge_mno", True))
+        Me.subeme_chi_edu_college_mno6.DataSource = Me.Collengemst52BindingSource
+        Me.subeme_chi_edu_college_mno6.DisplayMember = "collenge_name"
+        Me.subeme_chi_edu_college_mno6.FormattingEnabled = True
+        Me.subeme_chi_edu_college_mno6.Location = New System.Drawing.Point(510, 19)
+        Me.subeme_chi_edu_college_mno6.Name = "subeme_chi_edu_college_mno6"
+        Me.subeme_chi_edu_college_mno6.Size = New System.Drawing.Size(100, 20)
+        Me.subeme_chi_edu_college_mno6.TabIndex = 4
+        Me.subeme_chi_edu_college_mno6.ValueMember = "collenge_name"
+        '
+        'subeme_chi_edu_high_school_mno6
+        '
+        Me.subeme_chi_edu_high_school_mno6.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl2_6BindingSource, "high_school_mno", True))
+        Me.subeme_chi_edu_high_school_mno6.DataSource = Me.Schoolmstse5BindingSource
+        Me.subeme_chi_edu_high_school_mno6.DisplayMember = "school_name"
+        Me.subeme_chi_edu_high_school_mno6.FormattingEnabled = True
+        Me.subeme_chi_edu_high_school_mno6.Location = New System.Drawing.Point(400, 19)
+        Me.subeme_chi_edu_high_school_mno6.Name = "subeme_chi_edu_high_school_mno6"
+        Me.subeme_chi_edu_high_school_mno6.Size = New System.Drawing.Size(100, 20)
+        Me.subeme_chi_edu_high_school_mno6.TabIndex = 5
+        Me.subeme_chi_edu_high_school_mno6.ValueMember = "school_name"
+        '
+        'subeme_chi_edu_mid_school_mno6
+        '
+        Me.subeme_chi_edu_mid_school_mno6.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl2_6BindingSource, "mid_school_mno", True))
+        Me.subeme_chi_edu_mid_school_mno6.DataSource = Me.Schoolmstse51BindingSource
+        Me.subeme_chi_edu_mid_school_mno6.DisplayMember = "school_name"
+        Me.subeme_chi_edu_mid_school_mno6.FormattingEnabled = True
+        Me.subeme_chi_edu_mid_school_mno6.Location = New System.Drawing.Point(290, 19)
+        Me.subeme_chi_edu_mid_school_mno6.Name = "subeme_chi_edu_mid_school_mno6"
+        Me.subeme_chi_edu_mid_school_mno6.Size = New System.Drawing.Size(100, 20)
+        Me.subeme_chi_edu_mid_school_mno6.TabIndex = 6
+        Me.subeme_chi_edu_mid_school_mno6.ValueMember = "school_name"
+        '
+        'subeme_chi_edu_ele_school_mno6
+        '
+        Me.subeme_chi_edu_ele_school_mno6.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl2_6BindingSource, "ele_school_mno", True))
+        Me.subeme_chi_edu_ele_school_mno6.DataSource = Me.Schoolmstse52BindingSource
+        Me.subeme_chi_edu_ele_school_mno6.DisplayMember = "school_name"
+        Me.subeme_chi_edu_ele_school_mno6.FormattingEnabled = True
+        Me.subeme_chi_edu_ele_school_mno6.Location = New System.Drawing.Point(180, 19)
+        Me.subeme_chi_edu_ele_school_mno6.Name = "subeme_chi_edu_ele_school_mno6"
+        Me.subeme_chi_edu_ele_school_mno6.Size = New System.Drawing.Size(100, 20)
+        Me.subeme_chi_edu_ele_school_mno6.TabIndex = 7
+        Me.subeme_chi_edu_ele_school_mno6.ValueMember = "school_name"
+        '
+        'subeme_chi_edu_kind_school_mno6
+        '
+        Me.subeme_chi_edu_kind_school_mno6.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl2_6BindingSource, "kind_school_mno", True))
+        Me.subeme_chi_edu_kind_school_mno6.DataSource = Me.Schoolmstse53BindingSource
+        Me.subeme_chi_edu_kind_school_mno6.DisplayMember = "school_name"
+        Me.subeme_chi_edu_kind_school_mno6.FormattingEnabled = True
+        Me.subeme_chi_edu_kind_school_mno6.Location = New System.Drawing.Point(70, 19)
+        Me.subeme_chi_edu_kind_school_mno6.Name = "subeme_chi_edu_kind_school_mno6"
+        Me.subeme_chi_edu_kind_school_mno6.Size = New System.Drawing.Size(100, 20)
+        Me.subeme_chi_edu_kind_school_mno6.TabIndex = 8
+        Me.subeme_chi_edu_kind_school_mno6.ValueMember = "school_name"
+        '
+        'subeme_chi_edu_school_type_label6
+        '
+        Me.subeme_chi_edu_school_type_label6.AutoSize = True
+        Me.subeme_chi_edu_school_type_label6.Location = New System.Drawing.Point(5, 24)
+        Me.subeme_chi_edu_school_type_label6.Name = "subeme_chi_edu_school_type_label6"
+        Me.subeme_chi_edu_school_type_label6.Size = New System.Drawing.Size(60, 12)
+        Me.subeme_chi_edu_school_type_label6.TabIndex = 9
+        Me.subeme_chi_edu_school_type_label6.Text = "学校種別"
+        '
+        'subeme_chi_edu_college_label6
+        '
+        Me.subeme_chi_edu_college_label6.AutoSize = True
+        Me.subeme_chi_edu_college_label6.Location = New System.Drawing.Point(510, 3)
+        Me.subeme_chi_edu_college_label6.Name = "subeme_chi_edu_college_label6"
+        Me.subeme_chi_edu_college_label6.Size = New System.Drawing.Size(100, 12)
+        Me.subeme_chi_edu_college_label6.TabIndex = 10
+        Me.subeme_chi_edu_college_label6.Text = "大学"
+        '
+        'subeme_chi_edu_high_school_label6
+        '
+        Me.subeme_chi_edu_high_school_label6.AutoSize = True
+        Me.subeme_chi_edu_high_school_label6.Location = New System.Drawing.Point(400, 3)
+        Me.subeme_chi_edu_high_school_label6.Name = "subeme_chi_edu_high_school_label6"
+        Me.subeme_chi_edu_high_school_label6.Size = New System.Drawing.Size(100, 12)
+        Me.subeme_chi_edu_high_school_label6.TabIndex = 11
+        Me.subeme_chi_edu_high_school_label6.Text = "高校"
+        '
+        'subeme_chi_edu_mid_school_label6
+        '
+        Me.subeme_chi_edu_mid_school_label6.AutoSize = True
+        Me.subeme_chi_edu_mid_school_label6.Location = New System.Drawing.Point(290, 3)
+        Me.subeme_chi_edu_mid_school_label6.Name = "subeme_chi_edu_mid_school_label6"
+        Me.subeme_chi_edu_mid_school_label6.Size = New System.Drawing.Size(100, 12)
+        Me.subeme_chi_edu_mid_school_label6.TabIndex = 12
+        Me.subeme_chi_edu_mid_school_label6.Text = "中学校"
+        '
+        'subeme_chi_edu_ele_school_label6
+        '
+        Me.subeme_chi_edu_ele_school_label6.AutoSize = True
+        Me.subeme_chi_edu_ele_school_label6.Location = New System.Drawing.Point(180, 3)
+        Me.subeme_chi_edu_ele_school_label6.Name = "subeme_chi_edu_ele_school_label6"
+        Me.subeme_chi_edu_ele_school_label6.Size = New System.Drawing.Size(100, 12)
+        Me.subeme_chi_edu_ele_school_label6.TabIndex = 13
+        Me.subeme_chi_edu_ele_school_label6.Text = "小学校"
+        '
+        'subeme_chi_edu_kind_school_label6
+        '
+        Me.subeme_chi_edu_kind_school_label6.AutoSize = True
+        Me.subeme_chi_edu_kind_school_label6.Location = New System.Drawing.Point(70, 3)
+        Me.subeme_chi_edu_kind_school_label6.Name = "subeme_chi_edu_kind_school_label6"
+        Me.subeme_chi_edu_kind_school_label6.Size = New System.Drawing.Size(100, 12)
+        Me.subeme_chi_edu_kind_school_label6.TabIndex = 14
+        Me.subeme_chi_edu_kind_school_label6.Text = "幼稚園"
+        '
+        'subeme_chi_edu_all_val_panel6
+        '
+        Me.subeme_chi_edu_all_val_panel6.Controls.Add(Me.subeme_chi_edu_all_vals_label6)
+        Me.subeme_chi_edu_all_val_panel6.Controls.Add(Me.subeme_chi_edu_all_val_label6)
+        Me.subeme_chi_edu_all_val_panel6.Controls.Add(Me.subeme_chi_edu_all_upval_label6)
+        Me.subeme_chi_edu_all_val_panel6.Location = New System.Drawing.Point(851, 74)
+        Me.subeme_chi_edu_all_val_panel6.Name = "subeme_chi_edu_all_val_panel6"
+        Me.subeme_chi_edu_all_val_panel6.Size = New System.Drawing.Size(91, 46)
+        Me.subeme_chi_edu_all_val_panel6.TabIndex = 11
+        '
+        'subeme_chi_edu_all_vals_label6
+        '
+        Me.subeme_chi_edu_all_vals_label6.AutoSize = True
+        Me.subeme_chi_edu_all_vals_label6.Location = New System.Drawing.Point(3, 3)
+        Me.subeme_chi_edu_all_vals_label6.Name = "subeme_chi_edu_all_vals_label6"
+        Me.subeme_chi_edu_all_vals_label6.Size = New System.Drawing.Size(60, 12)
+        Me.subeme_chi_edu_all_vals_label6.TabIndex = 0
+        Me.subeme_chi_edu_all_vals_label6.Text = "合計金額"
+        '
+        'subeme_chi_edu_all_val_label6
+        '
+        Me.subeme_chi_edu_all_val_label6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_6BindingSource, "all_val", True))
+        Me.subeme_chi_edu_all_val_label6.Location = New System.Drawing.Point(3, 17)
+        Me.subeme_chi_edu_all_val_label6.Name = "subeme_chi_edu_all_val_label6"
+        Me.subeme_chi_edu_all_val_label6.Size = New System.Drawing.Size(80, 12)
+        Me.subeme_chi_edu_all_val_label6.TabIndex = 1
+        '
+        'subeme_chi_edu_all_upval_label6
+        '
+        Me.subeme_chi_edu_all_upval_label6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_6BindingSource, "upall_val", True))
+        Me.subeme_chi_edu_all_upval_label6.Location = New System.Drawing.Point(3, 30)
+        Me.subeme_chi_edu_all_upval_label6.Name = "subeme_chi_edu_all_upval_label6"
+        Me.subeme_chi_edu_all_upval_label6.Size = New System.Drawing.Size(80, 12)
+        Me.subeme_chi_edu_all_upval_label6.TabIndex = 2
+        '
+        'subeme_chi_edu7
+        '
+        Me.subeme_chi_edu7.Controls.Add(Me.subeme_chi_edu_grade_label7)
+        Me.subeme_chi_edu7.Controls.Add(Me.subeme_chi_edu_year_label7)
+        Me.subeme_chi_edu7.Controls.Add(Me.subeme_chi_edu_year_text7)
+        Me.subeme_chi_edu7.Controls.Add(Me.subeme_chi_edu_status_label7)
+        Me.subeme_chi_edu7.Controls.Add(Me.subeme_chi_edu_status_combo7)
+        Me.subeme_chi_edu7.Controls.Add(Me.subeme_chi_edu_fs_age_label7)
+        Me.subeme_chi_edu7.Controls.Add(Me.subeme_chi_edu_age_label7)
+        Me.subeme_chi_edu7.Controls.Add(Me.subeme_chi_edu_fsno_label7)
+        Me.subeme_chi_edu7.Controls.Add(Me.subeme_chi_edu_fsno_text7)
+        Me.subeme_chi_edu7.Controls.Add(Me.subeme_chi_edu_school_val_panel7)
+        Me.subeme_chi_edu7.Controls.Add(Me.subeme_chi_edu_school_type_panel7)
+        Me.subeme_chi_edu7.Controls.Add(Me.subeme_chi_edu_all_val_panel7)
+        Me.subeme_chi_edu7.Dock = System.Windows.Forms.DockStyle.Top
+        Me.subeme_chi_edu7.Location = New System.Drawing.Point(6, 806)
+        Me.subeme_chi_edu7.Name = "subeme_chi_edu7"
+        Me.subeme_chi_edu7.Size = New System.Drawing.Size(951, 124)
+        Me.subeme_chi_edu7.TabIndex = 8
+        '
+        'subeme_chi_edu_grade_label7
+        '
+        Me.subeme_chi_edu_grade_label7.AutoSize = True
+        Me.subeme_chi_edu_grade_label7.Location = New System.Drawing.Point(413, 8)
+        Me.subeme_chi_edu_grade_label7.Name = "subeme_chi_edu_grade_label7"
+        Me.subeme_chi_edu_grade_label7.Size = New System.Drawing.Size(30, 12)
+        Me.subeme_chi_edu_grade_label7.TabIndex = 0
+        Me.subeme_chi_edu_grade_label7.Text = "年生"
+        '
+        'subeme_chi_edu_year_label7
+        '
+        Me.subeme_chi_edu_year_label7.AutoSize = True
+        Me.subeme_chi_edu_year_label7.Location = New System.Drawing.Point(351, 8)
+        Me.subeme_chi_edu_year_label7.Name = "subeme_chi_edu_year_label7"
+        Me.subeme_chi_edu_year_label7.Size = New System.Drawing.Size(30, 12)
+        Me.subeme_chi_edu_year_label7.TabIndex = 1
+        Me.subeme_chi_edu_year_label7.Text = "学年"
+        '
+        'subeme_chi_edu_year_text7
+        '
+        Me.subeme_chi_edu_year_text7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_7BindingSource, "sch_status_grade", True))
+        Me.subeme_chi_edu_year_text7.Location = New System.Drawing.Point(387, 8)
+        Me.subeme_chi_edu_year_text7.Name = "subeme_chi_edu_year_text7"
+        Me.subeme_chi_edu_year_text7.Size = New System.Drawing.Size(20, 12)
+        Me.subeme_chi_edu_year_text7.TabIndex = 2
+        '
+        'subeme_chi_edu_status_label7
+        '
+        Me.subeme_chi_edu_status_label7.AutoSize = True
+        Me.subeme_chi_edu_status_label7.Location = New System.Drawing.Point(229, 8)
+        Me.subeme_chi_edu_status_label7.Name = "subeme_chi_edu_status_label7"
+        Me.subeme_chi_edu_status_label7.Size = New System.Drawing.Size(50, 12)
+        Me.subeme_chi_edu_status_label7.TabIndex = 3
+        Me.subeme_chi_edu_status_label7.Text = "就学状況"
+        '
+        'subeme_chi_edu_status_combo7
+        '
+        Me.subeme_chi_edu_status_combo7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_7BindingSource, "sch_status_mno", True))
+        Me.subeme_chi_edu_status_combo7.Location = New System.Drawing.Point(285, 8)
+        Me.subeme_chi_edu_status_combo7.Name = "subeme_chi_edu_status_combo7"
+        Me.subeme_chi_edu_status_combo7.Size = New System.Drawing.Size(60, 12)
+        Me.subeme_chi_edu_status_combo7.TabIndex = 4
+        '
+        'subeme_chi_edu_fs_age_label7
+        '
+        Me.subeme_chi_edu_fs_age_label7.AutoSize = True
+        Me.subeme_chi_edu_fs_age_label7.Location = New System.Drawing.Point(183, 8)
+        Me.subeme_chi_edu_fs_age_label7.Name = "subeme_chi_edu_fs_age_label7"
+        Me.subeme_chi_edu_fs_age_label7.Size = New System.Drawing.Size(40, 12)
+        Me.subeme_chi_edu_fs_age_label7.TabIndex = 5
+        '
+        'subeme_chi_edu_age_label7
+        '
+        Me.subeme_chi_edu_age_label7.AutoSize = True
+        Me.subeme_chi_edu_age_label7.Location = New System.Drawing.Point(147, 8)
+        Me.subeme_chi_edu_age_label7.Name = "subeme_chi_edu_age_label7"
+        Me.subeme_chi_edu_age_label7.Size = New System.Drawing.Size(30, 12)
+        Me.subeme_chi_edu_age_label7.TabIndex = 6
+        Me.subeme_chi_edu_age_label7.Text = "年齢"
+        '
+        'subeme_chi_edu_fsno_label7
+        '
+        Me.subeme_chi_edu_fsno_label7.AutoSize = True
+        Me.subeme_chi_edu_fsno_label7.Location = New System.Drawing.Point(5, 8)
+        Me.subeme_chi_edu_fsno_label7.Name = "subeme_chi_edu_fsno_label7"
+        Me.subeme_chi_edu_fsno_label7.Size = New System.Drawing.Size(40, 12)
+        Me.subeme_chi_edu_fsno_label7.TabIndex = 7
+        Me.subeme_chi_edu_fsno_label7.Text = "お子様"
+        '
+        'subeme_chi_edu_fsno_text7
+        '
+        Me.subeme_chi_edu_fsno_text7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_7BindingSource, "child_edu_fs_no", True))
+        Me.subeme_chi_edu_fsno_text7.Location = New System.Drawing.Point(51, 8)
+        Me.subeme_chi_edu_fsno_text7.Name = "subeme_chi_edu_fsno_text7"
+        Me.subeme_chi_edu_fsno_text7.Size = New System.Drawing.Size(90, 12)
+        Me.subeme_chi_edu_fsno_text7.TabIndex = 8
+        '
+        'subeme_chi_edu_school_val_panel7
+        '
+        Me.subeme_chi_edu_school_val_panel7.Controls.Add(Me.subeme_chi_edu_kind_school_val7)
+        Me.subeme_chi_edu_school_val_panel7.Controls.Add(Me.subeme_chi_edu_colleges_val_label7)
+        Me.subeme_chi_edu_school_val_panel7.Controls.Add(Me.subeme_chi_edu_college_val_det_btn7)
+        Me.subeme_chi_edu_school_val_panel7.Controls.Add(Me.subeme_chi_edu_college_val_label7)
+        Me.subeme_chi_edu_school_val_panel7.Controls.Add(Me.subeme_chi_edu_high_val_det_btn7)
+        Me.subeme_chi_edu_school_val_panel7.Controls.Add(Me.subeme_chi_edu_high_val_label7)
+        Me.subeme_chi_edu_school_val_panel7.Controls.Add(Me.subeme_chi_edu_mid_val_det_btn7)
+        Me.subeme_chi_edu_school_val_panel7.Controls.Add(Me.subeme_chi_edu_mid_val_label7)
+        Me.subeme_chi_edu_school_val_panel7.Controls.Add(Me.subeme_chi_edu_ele_val_det_btn7)
+        Me.subeme_chi_edu_school_val_panel7.Controls.Add(Me.subeme_chi_edu_ele_val_label7)
+        Me.subeme_chi_edu_school_val_panel7.Controls.Add(Me.subeme_chi_edu_kind_val_det_btn7)
+        Me.subeme_chi_edu_school_val_panel7.Controls.Add(Me.subeme_chi_edu_kind_val_label7)
+        Me.subeme_chi_edu_school_val_panel7.Controls.Add(Me.subeme_chi_edu_school_val_label7)
+        Me.subeme_chi_edu_school_val_panel7.Controls.Add(Me.subeme_chi_edu_ele_school_val7)
+        Me.subeme_chi_edu_school_val_panel7.Controls.Add(Me.subeme_chi_edu_mid_school_val7)
+        Me.subeme_chi_edu_school_val_panel7.Controls.Add(Me.subeme_chi_edu_high_school_val7)
+        Me.subeme_chi_edu_school_val_panel7.Controls.Add(Me.subeme_chi_edu_college_school_val7)
+        Me.subeme_chi_edu_school_val_panel7.Controls.Add(Me.subeme_chi_edu_school_test_val_btn7)
+        Me.subeme_chi_edu_school_val_panel7.Location = New System.Drawing.Point(3, 74)
+        Me.subeme_chi_edu_school_val_panel7.Name = "subeme_chi_edu_school_val_panel7"
+        Me.subeme_chi_edu_school_val_panel7.Size = New System.Drawing.Size(845, 46)
+        Me.subeme_chi_edu_school_val_panel7.TabIndex = 9
+        '
+        'subeme_chi_edu_kind_school_val7
+        '
+        Me.subeme_chi_edu_kind_school_val7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_7BindingSource, "kind_school_val", True))
+        Me.subeme_chi_edu_kind_school_val7.Location = New System.Drawing.Point(70, 19)
+        Me.subeme_chi_edu_kind_school_val7.Name = "subeme_chi_edu_kind_school_val7"
+        Me.subeme_chi_edu_kind_school_val7.Size = New System.Drawing.Size(58, 19)
+        Me.subeme_chi_edu_kind_school_val7.TabIndex = 0
+        '
+        'subeme_chi_edu_colleges_val_label7
+        '
+        Me.subeme_chi_edu_colleges_val_label7.AutoSize = True
+        Me.subeme_chi_edu_colleges_val_label7.Location = New System.Drawing.Point(620, 3)
+        Me.subeme_chi_edu_colleges_val_label7.Name = "subeme_chi_edu_colleges_val_label7"
+        Me.subeme_chi_edu_colleges_val_label7.Size = New System.Drawing.Size(100, 12)
+        Me.subeme_chi_edu_colleges_val_label7.TabIndex = 1
+        Me.subeme_chi_edu_colleges_val_label7.Text = "大学等"
+        '
+        'subeme_chi_edu_college_val_det_btn7
+        '
+        Me.subeme_chi_edu_college_val_det_btn7.Location = New System.Drawing.Point(570, 18)
+        Me.subeme_chi_edu_college_val_det_btn7.Name = "subeme_chi_edu_college_val_det_btn7"
+        Me.subeme_chi_edu_college_val_det_btn7.Size = New System.Drawing.Size(40, 21)
+        Me.subeme_chi_edu_college_val_det_btn7.TabIndex = 2
+        Me.subeme_chi_edu_college_val_det_btn7.Text = "詳細"
+        Me.subeme_chi_edu_college_val_det_btn7.UseVisualStyleBackColor = True
+        '
+        'subeme_chi_edu_college_val_label7
+        '
+        Me.subeme_chi_edu_college_val_label7.AutoSize = True
+        Me.subeme_chi_edu_college_val_label7.Location = New System.Drawing.Point(510, 3)
+        Me.subeme_chi_edu_college_val_label7.Name = "subeme_chi_edu_college_val_label7"
+        Me.subeme_chi_edu_college_val_label7.Size = New System.Drawing.Size(100, 12)
+        Me.subeme_chi_edu_college_val_label7.TabIndex = 3
+        Me.subeme_chi_edu_college_val_label7.Text = "大学"
+        '
+        'subeme_chi_edu_high_val_det_btn7
+        '
+        Me.subeme_chi_edu_high_val_det_btn7.Location = New System.Drawing.Point(460, 18)
+        Me.subeme_chi_edu_high_val_det_btn7.Name = "subeme_chi_edu_high_val_det_btn7"
+        Me.subeme_chi_edu_high_val_det_btn7.Size = New System.Drawing.Size(40, 21)
+        Me.subeme_chi_edu_high_val_det_btn7.TabIndex = 4
+        Me.subeme_chi_edu_high_val_det_btn7.Text = "詳細"
+        Me.subeme_chi_edu_high_val_det_btn7.UseVisualStyleBackColor = True
+        '
+        'subeme_chi_edu_high_val_label7
+        '
+        Me.subeme_chi_edu_high_val_label7.AutoSize = True
+        Me.subeme_chi_edu_high_val_label7.Location = New System.Drawing.Point(400, 3)
+        Me.subeme_chi_edu_high_val_label7.Name = "subeme_chi_edu_high_val_label7"
+        Me.subeme_chi_edu_high_val_label7.Size = New System.Drawing.Size(100, 12)
+        Me.subeme_chi_edu_high_val_label7.TabIndex = 5
+        Me.subeme_chi_edu_high_val_label7.Text = "高校"
+        '
+        'subeme_chi_edu_mid_val_det_btn7
+        '
+        Me.subeme_chi_edu_mid_val_det_btn7.Location = New System.Drawing.Point(350, 18)
+        Me.subeme_chi_edu_mid_val_det_btn7.Name = "subeme_chi_edu_mid_val_det_btn7"
+        Me.subeme_chi_edu_mid_val_det_btn7.Size = New System.Drawing.Size(40, 21)
+        Me.subeme_chi_edu_mid_val_det_btn7.TabIndex = 6
+        Me.subeme_chi_edu_mid_val_det_btn7.Text = "詳細"
+        Me.subeme_chi_edu_mid_val_det_btn7.UseVisualStyleBackColor = True
+        '
+        'subeme_chi_edu_mid_val_label7
+        '
+        Me.subeme_chi_edu_mid_val_label7.AutoSize = True
+        Me.subeme_chi_edu_mid_val_label7.Location = New System.Drawing.Point(290, 3)
+        Me.subeme_chi_edu_mid_val_label7.Name = "subeme_chi_edu_mid_val_label7"
+        Me.subeme_chi_edu_mid_val_label7.Size = New System.Drawing.Size(100, 12)
+        Me.subeme_chi_edu_mid_val_label7.TabIndex = 7
+        Me.subeme_chi_edu_mid_val_label7.Text = "中学校"
+        '
+        'subeme_chi_edu_ele_val_det_btn7
+        '
+        Me.subeme_chi_edu_ele_val_det_btn7.Location = New System.Drawing.Point(240, 18)
+        Me.subeme_chi_edu_ele_val_det_btn7.Name = "subeme_chi_edu_ele_val_det_btn7"
+        Me.subeme_chi_edu_ele_val_det_btn7.Size = New System.Drawing.Size(40, 21)
+        Me.subeme_chi_edu_ele_val_det_btn7.TabIndex = 8
+        Me.subeme_chi_edu_ele_val_det_btn7.Text = "詳細"
+        Me.subeme_chi_edu_ele_val_det_btn7.UseVisualStyleBackColor = True
+        '
+        'subeme_chi_edu_ele_val_label7
+        '
+        Me.subeme_chi_edu_ele_val_label7.AutoSize = True
+        Me.subeme_chi_edu_ele_val_label7.Location = New System.Drawing.Point(180, 3)
+        Me.subeme_chi_edu_ele_val_label7.Name = "subeme_chi_edu_ele_val_label7"
+        Me.subeme_chi_edu_ele_val_label7.Size = New System.Drawing.Size(100, 12)
+        Me.subeme_chi_edu_ele_val_label7.TabIndex = 9
+        Me.subeme_chi_edu_ele_val_label7.Text = "小学校"
+        '
+        'subeme_chi_edu_kind_val_det_btn7
+        '
+        Me.subeme_chi_edu_kind_val_det_btn7.Location = New System.Drawing.Point(130, 18)
+        Me.subeme_chi_edu_kind_val_det_btn7.Name = "subeme_chi_edu_kind_val_det_btn7"
+        Me.subeme_chi_edu_kind_val_det_btn7.Size = New System.Drawing.Size(40, 21)
+        Me.subeme_chi_edu_kind_val_det_btn7.TabIndex = 10
+        Me.subeme_chi_edu_kind_val_det_btn7.Text = "詳細"
+        Me.subeme_chi_edu_kind_val_det_btn7.UseVisualStyleBackColor = True
+        '
+        'subeme_chi_edu_kind_val_label7
+        '
+        Me.subeme_chi_edu_kind_val_label7.AutoSize = True
+        Me.subeme_chi_edu_kind_val_label7.Location = New System.Drawing.Point(70, 3)
+        Me.subeme_chi_edu_kind_val_label7.Name = "subeme_chi_edu_kind_val_label7"
+        Me.subeme_chi_edu_kind_val_label7.Size = New System.Drawing.Size(100, 12)
+        Me.subeme_chi_edu_kind_val_label7.TabIndex = 11
+        Me.subeme_chi_edu_kind_val_label7.Text = "幼稚園"
+        '
+        'subeme_chi_edu_school_val_label7
+        '
+        Me.subeme_chi_edu_school_val_label7.AutoSize = True
+        Me.subeme_chi_edu_school_val_label7.Location = New System.Drawing.Point(5, 24)
+        Me.subeme_chi_edu_school_val_label7.Name = "subeme_chi_edu_school_val_label7"
+        Me.subeme_chi_edu_school_val_label7.Size = New System.Drawing.Size(60, 12)
+        Me.subeme_chi_edu_school_val_label7.TabIndex = 12
+        Me.subeme_chi_edu_school_val_label7.Text = "教育費"
+        '
+        'subeme_chi_edu_ele_school_val7
+        '
+        Me.subeme_chi_edu_ele_school_val7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_7BindingSource, "ele_school_val", True))
+        Me.subeme_chi_edu_ele_school_val7.Location = New System.Drawing.Point(180, 19)
+        Me.subeme_chi_edu_ele_school_val7.Name = "subeme_chi_edu_ele_school_val7"
+        Me.subeme_chi_edu_ele_school_val7.Size = New System.Drawing.Size(58, 19)
+        Me.subeme_chi_edu_ele_school_val7.TabIndex = 13
+        '
+        'subeme_chi_edu_mid_school_val7
+        '
+        Me.subeme_chi_edu_mid_school_val7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_7BindingSource, "mid_school_val", True))
+        Me.subeme_chi_edu_mid_school_val7.Location = New System.Drawing.Point(290, 19)
+        Me.subeme_chi_edu_mid_school_val7.Name = "subeme_chi_edu_mid_school_val7"
+        Me.subeme_chi_edu_mid_school_val7.Size = New System.Drawing.Size(58, 19)
+        Me.subeme_chi_edu_mid_school_val7.TabIndex = 14
+        '
+        'subeme_chi_edu_high_school_val7
+        '
+        Me.subeme_chi_edu_high_school_val7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_7BindingSource, "high_school_val", True))
+        Me.subeme_chi_edu_high_school_val7.Location = New System.Drawing.Point(400, 19)
+        Me.subeme_chi_edu_high_school_val7.Name = "subeme_chi_edu_high_school_val7"
+        Me.subeme_chi_edu_high_school_val7.Size = New System.Drawing.Size(58, 19)
+        Me.subeme_chi_edu_high_school_val7.TabIndex = 15
+        '
+        'subeme_chi_edu_college_school_val7
+        '
+        Me.subeme_chi_edu_college_school_val7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_7BindingSource, "univ_school_val", True))
+        Me.subeme_chi_edu_college_school_val7.Location = New System.Drawing.Point(510, 19)
+        Me.subeme_chi_edu_college_school_val7.Name = "subeme_chi_edu_college_school_val7"
+        Me.subeme_chi_edu_college_school_val7.Size = New System.Drawing.Size(58, 19)
+        Me.subeme_chi_edu_college_school_val7.TabIndex = 16
+        '
+        'subeme_chi_edu_school_test_val_btn7
+        '
+        Me.subeme_chi_edu_school_test_val_btn7.Location = New System.Drawing.Point(620, 17)
+        Me.subeme_chi_edu_school_test_val_btn7.Name = "subeme_chi_edu_school_test_val_btn7"
+        Me.subeme_chi_edu_school_test_val_btn7.Size = New System.Drawing.Size(100, 23)
+        Me.subeme_chi_edu_school_test_val_btn7.TabIndex = 17
+        Me.subeme_chi_edu_school_test_val_btn7.Text = "教育費参考資料"
+        Me.subeme_chi_edu_school_test_val_btn7.UseVisualStyleBackColor = True
+        '
+        'subeme_chi_edu_school_type_panel7
+        '
+        Me.subeme_chi_edu_school_type_panel7.Controls.Add(Me.subeme_chi_edu_area_mno7)
+        Me.subeme_chi_edu_school_type_panel7.Controls.Add(Me.subeme_chi_edu_area_label7)
+        Me.subeme_chi_edu_school_type_panel7.Controls.Add(Me.subeme_chi_edu_study_mno7)
+        Me.subeme_chi_edu_school_type_panel7.Controls.Add(Me.subeme_chi_edu_colleges_label7)
+        Me.subeme_chi_edu_school_type_panel7.Controls.Add(Me.subeme_chi_edu_college_mno7)
+        Me.subeme_chi_edu_school_type_panel7.Controls.Add(Me.subeme_chi_edu_high_school_mno7)
+        Me.subeme_chi_edu_school_type_panel7.Controls.Add(Me.subeme_chi_edu_mid_school_mno7)
+        Me.subeme_chi_edu_school_type_panel7.Controls.Add(Me.subeme_chi_edu_ele_school_mno7)
+        Me.subeme_chi_edu_school_type_panel7.Controls.Add(Me.subeme_chi_edu_kind_school_mno7)
+        Me.subeme_chi_edu_school_type_panel7.Controls.Add(Me.subeme_chi_edu_school_type_label7)
+        Me.subeme_chi_edu_school_type_panel7.Controls.Add(Me.subeme_chi_edu_college_label7)
+        Me.subeme_chi_edu_school_type_panel7.Controls.Add(Me.subeme_chi_edu_high_school_label7)
+        Me.subeme_chi_edu_school_type_panel7.Controls.Add(Me.subeme_chi_edu_mid_school_label7)
+        Me.subeme_chi_edu_school_type_panel7.Controls.Add(Me.subeme_chi_edu_ele_school_label7)
+        Me.subeme_chi_edu_school_type_panel7.Controls.Add(Me.subeme_chi_edu_kind_school_label7)
+        Me.subeme_chi_edu_school_type_panel7.Location = New System.Drawing.Point(3, 26)
+        Me.subeme_chi_edu_school_type_panel7.Name = "subeme_chi_edu_school_type_panel7"
+        Me.subeme_chi_edu_school_type_panel7.Size = New System.Drawing.Size(941, 46)
+        Me.subeme_chi_edu_school_type_panel7.TabIndex = 10
+        '
+        'subeme_chi_edu_area_mno7
+        '
+        Me.subeme_chi_edu_area_mno7.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl2_7BindingSource, "area_mno", True))
+        Me.subeme_chi_edu_area_mno7.DataSource = Me.Areamst62BindingSource
+        Me.subeme_chi_edu_area_mno7.DisplayMember = "area_name"
+        Me.subeme_chi_edu_area_mno7.FormattingEnabled = True
+        Me.subeme_chi_edu_area_mno7.Location = New System.Drawing.Point(730, 19)
+        Me.subeme_chi_edu_area_mno7.Name = "subeme_chi_edu_area_mno7"
+        Me.subeme_chi_edu_area_mno7.Size = New System.Drawing.Size(100, 20)
+        Me.subeme_chi_edu_area_mno7.TabIndex = 0
+        Me.subeme_chi_edu_area_mno7.ValueMember = "area_name"
+        '
+        'subeme_chi_edu_area_label7
+        '
+        Me.subeme_chi_edu_area_label7.AutoSize = True
+        Me.subeme_chi_edu_area_label7.Location = New System.Drawing.Point(730, 3)
+        Me.subeme_chi_edu_area_label7.Name = "subeme_chi_edu_area_label7"
+        Me.subeme_chi_edu_area_label7.Size = New System.Drawing.Size(100, 12)
+        Me.subeme_chi_edu_area_label7.TabIndex = 1
+        Me.subeme_chi_edu_area_label7.Text = "住まい"
+        '
+        'subeme_chi_edu_study_mno7
+        '
+        Me.subeme_chi_edu_study_mno7.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl2_7BindingSource, "study_mno", True))
+        Me.subeme_chi_edu_study_mno7.DataSource = Me.Studymst62BindingSource
+        Me.subeme_chi_edu_study_mno7.DisplayMember = "study_name"
+        Me.subeme_chi_edu_study_mno7.FormattingEnabled = True
+        Me.subeme_chi_edu_study_mno7.Location = New System.Drawing.Point(620, 19)
+        Me.subeme_chi_edu_study_mno7.Name = "subeme_chi_edu_study_mno7"
+        Me.subeme_chi_edu_study_mno7.Size = New System.Drawing.Size(100, 20)
+        Me.subeme_chi_edu_study_mno7.TabIndex = 2
+        Me.subeme_chi_edu_study_mno7.ValueMember = "study_name"
+        '
+        'subeme_chi_edu_colleges_label7
+        '
+        Me.subeme_chi_edu_colleges_label7.AutoSize = True
+        Me.subeme_chi_edu_colleges_label7.Location = New System.Drawing.Point(620, 3)
+        Me.subeme_chi_edu_colleges_label7.Name = "subeme_chi_edu_colleges_label7"
+        Me.subeme_chi_edu_colleges_label7.Size = New System.Drawing.Size(100, 12)
+        Me.subeme_chi_edu_colleges_label7.TabIndex = 3
+        Me.subeme_chi_edu_colleges_label7.Text = "学部"
+        '
+        'subeme_chi_edu_college_mno7
+        '
+        Me.subeme_chi_edu_college_mno7.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl2_7BindingSource, "collenge_mno", True))
+        Me.subeme_chi_edu_college_mno7.DataSource = Me.Collengemst62BindingSource
+        Me.subeme_chi_edu_college_mno7.DisplayMember = "collenge_name"
+        Me.subeme_chi_edu_college_mno7.FormattingEnabled = True
+        Me.subeme_chi_edu_college_mno7.Location = New System.Drawing.Point(510, 19)
+        Me.subeme_chi_edu_college_mno7.Name = "subeme_chi_edu_college_mno7"
+        Me.subeme_chi_edu_college_mno7.Size = New System.Drawing.Size(100, 20)
+        Me.subeme_chi_edu_college_mno7.TabIndex = 4
+        Me.subeme_chi_edu_college_mno7.ValueMember = "collenge_name"
+        '
+        'subeme_chi_edu_high_school_mno7
+        '
+        Me.subeme_chi_edu_high_school_mno7.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl2_7BindingSource, "high_school_mno", True))
+        Me.subeme_chi_edu_high_school_mno7.DataSource = Me.Schoolmstse6BindingSource
+        Me.subeme_chi_edu_high_school_mno7.DisplayMember = "school_name"
+        Me.subeme_chi_edu_high_school_mno7.FormattingEnabled = True
+        Me.subeme_chi_edu_high_school_mno7.Location = New System.Drawing.Point(400, 19)
+        Me.subeme_chi_edu_high_school_mno7.Name = "subeme_chi_edu_high_school_mno7"
+        Me.subeme_chi_edu_high_school_mno7.Size = New System.Drawing.Size(100, 20)
+        Me.subeme_chi_edu_high_school_mno7.TabIndex = 5
+        Me.subeme_chi_edu_high_school_mno7.ValueMember = "school_name"
+        '
+        'subeme_chi_edu_mid_school_mno7
+        '
+        Me.subeme_chi_edu_mid_school_mno7.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl2_7BindingSource, "mid_school_mno", True))
+        Me.subeme_chi_edu_mid_school_mno7.DataSource = Me.Schoolmstse61BindingSource
+        Me.subeme_chi_edu_mid_school_mno7.DisplayMember = "school_name"
+        Me.subeme_chi_edu_mid_school_mno7.FormattingEnabled = True
+        Me.subeme_chi_edu_mid_school_mno7.Location = New System.Drawing.Point(290, 19)
+        Me.subeme_chi_edu_mid_school_mno7.Name = "subeme_chi_edu_mid_school_mno7"
+        Me.subeme_chi_edu_mid_school_mno7.Size = New System.Drawing.Size(100, 20)
+        Me.subeme_chi_edu_mid_school_mno7.TabIndex = 6
+        Me.subeme_chi_edu_mid_school_mno7.ValueMember = "school_name"
+        '
+        'subeme_chi_edu_ele_school_mno7
+        '
+        Me.subeme_chi_edu_ele_school_mno7.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl2_7BindingSource, "ele_school_mno", True))
+        Me.subeme_chi_edu_ele_school_mno7.DataSource = Me.Schoolmstse62BindingSource
+        Me.subeme_chi_edu_ele_school_mno7.DisplayMember = "school_name"
+        Me.subeme_chi_edu_ele_school_mno7.FormattingEnabled = True
+        Me.subeme_chi_edu_ele_school_mno7.Location = New System.Drawing.Point(180, 19)
+        Me.subeme_chi_edu_ele_school_mno7.Name = "subeme_chi_edu_ele_school_mno7"
+        Me.subeme_chi_edu_ele_school_mno7.Size = New System.Drawing.Size(100, 20)
+        Me.subeme_chi_edu_ele_school_mno7.TabIndex = 7
+        Me.subeme_chi_edu_ele_school_mno7.ValueMember = "school_name"
+        '
+        'subeme_chi_edu_kind_school_mno7
+        '
+        Me.subeme_chi_edu_kind_school_mno7.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl2_7BindingSource, "kind_school_mno", True))
+        Me.subeme_chi_edu_kind_school_mno7.DataSource = Me.Schoolmstse63BindingSource
+        Me.subeme_chi_edu_kind_school_mno7.DisplayMember = "school_name"
+        Me.subeme_chi_edu_kind_school_mno7.FormattingEnabled = True
+        Me.subeme_chi_edu_kind_school_mno7.Location = New System.Drawing.Point(70, 19)
+        Me.subeme_chi_edu_kind_school_mno7.Name = "subeme_chi_edu_kind_school_mno7"
+        Me.subeme_chi_edu_kind_school_mno7.Size = New System.Drawing.Size(100, 20)
+        Me.subeme_chi_edu_kind_school_mno7.TabIndex = 8
+        Me.subeme_chi_edu_kind_school_mno7.ValueMember = "school_name"
+        '
+        'subeme_chi_edu_school_type_label7
+        '
+        Me.subeme_chi_edu_school_type_label7.AutoSize = True
+        Me.subeme_chi_edu_school_type_label7.Location = New System.Drawing.Point(5, 24)
+        Me.subeme_chi_edu_school_type_label7.Name = "subeme_chi_edu_school_type_label7"
+        Me.subeme_chi_edu_school_type_label7.Size = New System.Drawing.Size(60, 12)
+        Me.subeme_chi_edu_school_type_label7.TabIndex = 9
+        Me.subeme_chi_edu_school_type_label7.Text = "学校種別"
+        '
+        'subeme_chi_edu_college_label7
+        '
+        Me.subeme_chi_edu_college_label7.AutoSize = True
+        Me.subeme_chi_edu_college_label7.Location = New System.Drawing.Point(510, 3)
+        Me.subeme_chi_edu_college_label7.Name = "subeme_chi_edu_college_label7"
+        Me.subeme_chi_edu_college_label7.Size = New System.Drawing.Size(100, 12)
+        Me.subeme_chi_edu_college_label7.TabIndex = 10
+        Me.subeme_chi_edu_college_label7.Text = "大学"
+        '
+        'subeme_chi_edu_high_school_label7
+        '
+        Me.subeme_chi_edu_high_school_label7.AutoSize = True
+        Me.subeme_chi_edu_high_school_label7.Location = New System.Drawing.Point(400, 3)
+        Me.subeme_chi_edu_high_school_label7.Name = "subeme_chi_edu_high_school_label7"
+        Me.subeme_chi_edu_high_school_label7.Size = New System.Drawing.Size(100, 12)
+        Me.subeme_chi_edu_high_school_label7.TabIndex = 11
+        Me.subeme_chi_edu_high_school_label7.Text = "高校"
+        '
+        'subeme_chi_edu_mid_school_label7
+        '
+        Me.subeme_chi_edu_mid_school_label7.AutoSize = True
+        Me.subeme_chi_edu_mid_school_label7.Location = New System.Drawing.Point(290, 3)
+        Me.subeme_chi_edu_mid_school_label7.Name = "subeme_chi_edu_mid_school_label7"
+        Me.subeme_chi_edu_mid_school_label7.Size = New System.Drawing.Size(100, 12)
+        Me.subeme_chi_edu_mid_school_label7.TabIndex = 12
+        Me.subeme_chi_edu_mid_school_label7.Text = "中学校"
+        '
+        'subeme_chi_edu_ele_school_label7
+        '
+        Me.subeme_chi_edu_ele_school_label7.AutoSize = True
+        Me.subeme_chi_edu_ele_school_label7.Location = New System.Drawing.Point(180, 3)
+        Me.subeme_chi_edu_ele_school_label7.Name = "subeme_chi_edu_ele_school_label7"
+        Me.subeme_chi_edu_ele_school_label7.Size = New System.Drawing.Size(100, 12)
+        Me.subeme_chi_edu_ele_school_label7.TabIndex = 13
+        Me.subeme_chi_edu_ele_school_label7.Text = "小学校"
+        '
+        'subeme_chi_edu_kind_school_label7
+        '
+        Me.subeme_chi_edu_kind_school_label7.AutoSize = True
+        Me.subeme_chi_edu_kind_school_label7.Location = New System.Drawing.Point(70, 3)
+        Me.subeme_chi_edu_kind_school_label7.Name = "subeme_chi_edu_kind_school_label7"
+        Me.subeme_chi_edu_kind_school_label7.Size = New System.Drawing.Size(100, 12)
+        Me.subeme_chi_edu_kind_school_label7.TabIndex = 14
+        Me.subeme_chi_edu_kind_school_label7.Text = "幼稚園"
+        '
+        'subeme_chi_edu_all_val_panel7
+        '
+        Me.subeme_chi_edu_all_val_panel7.Controls.Add(Me.subeme_chi_edu_all_vals_label7)
+        Me.subeme_chi_edu_all_val_panel7.Controls.Add(Me.subeme_chi_edu_all_val_label7)
+        Me.subeme_chi_edu_all_val_panel7.Controls.Add(Me.subeme_chi_edu_all_upval_label7)
+        Me.subeme_chi_edu_all_val_panel7.Location = New System.Drawing.Point(851, 74)
+        Me.subeme_chi_edu_all_val_panel7.Name = "subeme_chi_edu_all_val_panel7"
+        Me.subeme_chi_edu_all_val_panel7.Size = New System.Drawing.Size(91, 46)
+        Me.subeme_chi_edu_all_val_panel7.TabIndex = 11
+        '
+        'subeme_chi_edu_all_vals_label7
+        '
+        Me.subeme_chi_edu_all_vals_label7.AutoSize = True
+        Me.subeme_chi_edu_all_vals_label7.Location = New System.Drawing.Point(3, 3)
+        Me.subeme_chi_edu_all_vals_label7.Name = "subeme_chi_edu_all_vals_label7"
+        Me.subeme_chi_edu_all_vals_label7.Size = New System.Drawing.Size(60, 12)
+        Me.subeme_chi_edu_all_vals_label7.TabIndex = 0
+        Me.subeme_chi_edu_all_vals_label7.Text = "合計金額"
+        '
+        'subeme_chi_edu_all_val_label7
+        '
+        Me.subeme_chi_edu_all_val_label7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_7BindingSource, "all_val", True))
+        Me.subeme_chi_edu_all_val_label7.Location = New System.Drawing.Point(3, 17)
+        Me.subeme_chi_edu_all_val_label7.Name = "subeme_chi_edu_all_val_label7"
+        Me.subeme_chi_edu_all_val_label7.Size = New System.Drawing.Size(80, 12)
+        Me.subeme_chi_edu_all_val_label7.TabIndex = 1
+        '
+        'subeme_chi_edu_all_upval_label7
+        '
+        Me.subeme_chi_edu_all_upval_label7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_7BindingSource, "upall_val", True))
+        Me.subeme_chi_edu_all_upval_label7.Location = New System.Drawing.Point(3, 30)
+        Me.subeme_chi_edu_all_upval_label7.Name = "subeme_chi_edu_all_upval_label7"
+        Me.subeme_chi_edu_all_upval_label7.Size = New System.Drawing.Size(80, 12)
+        Me.subeme_chi_edu_all_upval_label7.TabIndex = 2
+        '
+        'subeme_chi_edu8
+        '
+        Me.subeme_chi_edu8.Controls.Add(Me.subeme_chi_edu_grade_label8)
+        Me.subeme_chi_edu8.Controls.Add(Me.subeme_chi_edu_year_label8)
+        Me.subeme_chi_edu8.Controls.Add(Me.subeme_chi_edu_year_text8)
+        Me.subeme_chi_edu8.Controls.Add(Me.subeme_chi_edu_status_label8)
+        Me.subeme_chi_edu8.Controls.Add(Me.subeme_chi_edu_status_combo8)
+        Me.subeme_chi_edu8.Controls.Add(Me.subeme_chi_edu_fs_age_label8)
+        Me.subeme_chi_edu8.Controls.Add(Me.subeme_chi_edu_age_label8)
+        Me.subeme_chi_edu8.Controls.Add(Me.subeme_chi_edu_fsno_label8)
+        Me.subeme_chi_edu8.Controls.Add(Me.subeme_chi_edu_fsno_text8)
+        Me.subeme_chi_edu8.Controls.Add(Me.subeme_chi_edu_school_val_panel8)
+        Me.subeme_chi_edu8.Controls.Add(Me.subeme_chi_edu_school_type_panel8)
+        Me.subeme_chi_edu8.Controls.Add(Me.subeme_chi_edu_all_val_panel8)
+        Me.subeme_chi_edu8.Dock = System.Windows.Forms.DockStyle.Top
+        Me.subeme_chi_edu8.Location = New System.Drawing.Point(6, 934)
+        Me.subeme_chi_edu8.Name = "subeme_chi_edu8"
+        Me.subeme_chi_edu8.Size = New System.Drawing.Size(951, 124)
+        Me.subeme_chi_edu8.TabIndex = 9
+        '
+        'subeme_chi_edu_grade_label8
+        '
+        Me.subeme_chi_edu_grade_label8.AutoSize = True
+        Me.subeme_chi_edu_grade_label8.Location = New System.Drawing.Point(413, 8)
+        Me.subeme_chi_edu_grade_label8.Name = "subeme_chi_edu_grade_label8"
+        Me.subeme_chi_edu_grade_label8.Size = New System.Drawing.Size(30, 12)
+        Me.subeme_chi_edu_grade_label8.TabIndex = 0
+        Me.subeme_chi_edu_grade_label8.Text = "年生"
+        '
+        'subeme_chi_edu_year_label8
+        '
+        Me.subeme_chi_edu_year_label8.AutoSize = True
+        Me.subeme_chi_edu_year_label8.Location = New System.Drawing.Point(351, 8)
+        Me.subeme_chi_edu_year_label8.Name = "subeme_chi_edu_year_label8"
+        Me.subeme_chi_edu_year_label8.Size = New System.Drawing.Size(30, 12)
+        Me.subeme_chi_edu_year_label8.TabIndex = 1
+        Me.subeme_chi_edu_year_label8.Text = "学年"
+        '
+        'subeme_chi_edu_year_text8
+        '
+        Me.subeme_chi_edu_year_text8.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_8BindingSource, "sch_status_grade", True))
+        Me.subeme_chi_edu_year_text8.Location = New System.Drawing.Point(387, 8)
+        Me.subeme_chi_edu_year_text8.Name = "subeme_chi_edu_year_text8"
+        Me.subeme_chi_edu_year_text8.Size = New System.Drawing.Size(20, 12)
+        Me.subeme_chi_edu_year_text8.TabIndex = 2
+        '
+        'subeme_chi_edu_status_label8
+        '
+        Me.subeme_chi_edu_status_label8.AutoSize = True
+        Me.subeme_chi_edu_status_label8.Location = New System.Drawing.Point(229, 8)
+        Me.subeme_chi_edu_status_label8.Name = "subeme_chi_edu_status_label8"
+        Me.subeme_chi_edu_status_label8.Size = New System.Drawing.Size(50, 12)
+        Me.subeme_chi_edu_status_label8.TabIndex = 3
+        Me.subeme_chi_edu_status_label8.Text = "就学状況"
+        '
+        'subeme_chi_edu_status_combo8
+        '
+        Me.subeme_chi_edu_status_combo8.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_8BindingSource, "sch_status_mno", True))
+        Me.subeme_chi_edu_status_combo8.Location = New System.Drawing.Point(285, 8)
+        Me.subeme_chi_edu_status_combo8.Name = "subeme_chi_edu_status_combo8"
+        Me.subeme_chi_edu_status_combo8.Size = New System.Drawing.Size(60, 12)
+        Me.subeme_chi_edu_status_combo8.TabIndex = 4
+        '
+        'subeme_chi_edu_fs_age_label8
+        '
+        Me.subeme_chi_edu_fs_age_label8.AutoSize = True
+        Me.subeme_chi_edu_fs_age_label8.Location = New System.Drawing.Point(183, 8)
+        Me.subeme_chi_edu_fs_age_label8.Name = "subeme_chi_edu_fs_age_label8"
+        Me.subeme_chi_edu_fs_age_label8.Size = New System.Drawing.Size(40, 12)
+        Me.subeme_chi_edu_fs_age_label8.TabIndex = 5
+        '
+        'subeme_chi_edu_age_label8
+        '
+        Me.subeme_chi_edu_age_label8.AutoSize = True
+        Me.subeme_chi_edu_age_label8.Location = New System.Drawing.Point(147, 8)
+        Me.subeme_chi_edu_age_label8.Name = "subeme_chi_edu_age_label8"
+        Me.subeme_chi_edu_age_label8.Size = New System.Drawing.Size(30, 12)
+        Me.subeme_chi_edu_age_label8.TabIndex = 6
+        Me.subeme_chi_edu_age_label8.Text = "年齢"
+        '
+        'subeme_chi_edu_fsno_label8
+        '
+        Me.subeme_chi_edu_fsno_label8.AutoSize = True
+        Me.subeme_chi_edu_fsno_label8.Location = New System.Drawing.Point(5, 8)
+        Me.subeme_chi_edu_fsno_label8.Name = "subeme_chi_edu_fsno_label8"
+        Me.subeme_chi_edu_fsno_label8.Size = New System.Drawing.Size(40, 12)
+        Me.subeme_chi_edu_fsno_label8.TabIndex = 7
+        Me.subeme_chi_edu_fsno_label8.Text = "お子様"
+        '
+        'subeme_chi_edu_fsno_text8
+        '
+        Me.subeme_chi_edu_fsno_text8.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_8BindingSource, "child_edu_fs_no", True))
+        Me.subeme_chi_edu_fsno_text8.Location = New System.Drawing.Point(51, 8)
+        Me.subeme_chi_edu_fsno_text8.Name = "subeme_chi_edu_fsno_text8"
+        Me.subeme_chi_edu_fsno_text8.Size = New System.Drawing.Size(90, 12)
+        Me.subeme_chi_edu_fsno_text8.TabIndex = 8
+        '
+        'subeme_chi_edu_school_val_panel8
+        '
+        Me.subeme_chi_edu_school_val_panel8.Controls.Add(Me.subeme_chi_edu_college_school_val8)
+        Me.subeme_chi_edu_school_val_panel8.Controls.Add(Me.subeme_chi_edu_kind_school_val8)
+        Me.subeme_chi_edu_school_val_panel8.Controls.Add(Me.subeme_chi_edu_colleges_val_label8)
+        Me.subeme_chi_edu_school_val_panel8.Controls.Add(Me.subeme_chi_edu_college_val_det_btn8)
+        Me.subeme_chi_edu_school_val_panel8.Controls.Add(Me.subeme_chi_edu_college_val_label8)
+        Me.subeme_chi_edu_school_val_panel8.Controls.Add(Me.subeme_chi_edu_high_val_det_btn8)
+        Me.subeme_chi_edu_school_val_panel8.Controls.Add(Me.subeme_chi_edu_high_val_label8)
+        Me.subeme_chi_edu_school_val_panel8.Controls.Add(Me.subeme_chi_edu_mid_val_det_btn8)
+        Me.subeme_chi_edu_school_val_panel8.Controls.Add(Me.subeme_chi_edu_mid_val_label8)
+        Me.subeme_chi_edu_school_val_panel8.Controls.Add(Me.subeme_chi_edu_ele_val_det_btn8)
+        Me.subeme_chi_edu_school_val_panel8.Controls.Add(Me.subeme_chi_edu_ele_val_label8)
+        Me.subeme_chi_edu_school_val_panel8.Controls.Add(Me.subeme_chi_edu_kind_val_det_btn8)
+        Me.subeme_chi_edu_school_val_panel8.Controls.Add(Me.subeme_chi_edu_kind_val_label8)
+        Me.subeme_chi_edu_school_val_panel8.Controls.Add(Me.subeme_chi_edu_school_val_label8)
+        Me.subeme_chi_edu_school_val_panel8.Controls.Add(Me.subeme_chi_edu_ele_school_val8)
+        Me.subeme_chi_edu_school_val_panel8.Controls.Add(Me.subeme_chi_edu_mid_school_val8)
+        Me.subeme_chi_edu_school_val_panel8.Controls.Add(Me.subeme_chi_edu_high_school_val8)
+        Me.subeme_chi_edu_school_val_panel8.Controls.Add(Me.subeme_chi_edu_school_test_val_btn8)
+        Me.subeme_chi_edu_school_val_panel8.Location = New System.Drawing.Point(3, 74)
+        Me.subeme_chi_edu_school_val_panel8.Name = "subeme_chi_edu_school_val_panel8"
+        Me.subeme_chi_edu_school_val_panel8.Size = New System.Drawing.Size(845, 46)
+        Me.subeme_chi_edu_school_val_panel8.TabIndex = 9
+        '
+        'subeme_chi_edu_college_school_val8
+        '
+        Me.subeme_chi_edu_college_school_val8.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_8BindingSource, "univ_school_val", True))
+        Me.subeme_chi_edu_college_school_val8.Location = New System.Drawing.Point(510, 19)
+        Me.subeme_chi_edu_college_school_val8.Name = "subeme_chi_edu_college_school_val8"
+        Me.subeme_chi_edu_college_school_val8.Size = New System.Drawing.Size(58, 19)
+        Me.subeme_chi_edu_college_school_val8.TabIndex = 0
+        '
+        'subeme_chi_edu_kind_school_val8
+        '
+        Me.subeme_chi_edu_kind_school_val8.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_8BindingSource, "kind_school_val", True))
+        Me.subeme_chi_edu_kind_school_val8.Location = New System.Drawing.Point(70, 19)
+        Me.subeme_chi_edu_kind_school_val8.Name = "subeme_chi_edu_kind_school_val8"
+        Me.subeme_chi_edu_kind_school_val8.Size = New System.Drawing.Size(58, 19)
+        Me.subeme_chi_edu_kind_school_val8.TabIndex = 1
+        '
+        'subeme_chi_edu_colleges_val_label8
+        '
+        Me.subeme_chi_edu_colleges_val_label8.AutoSize = True
+        Me.subeme_chi_edu_colleges_val_label8.Location = New System.Drawing.Point(620, 3)
+        Me.subeme_chi_edu_colleges_val_label8.Name = "subeme_chi_edu_colleges_val_label8"
+        Me.subeme_chi_edu_colleges_val_label8.Size = New System.Drawing.Size(100, 12)
+        Me.subeme_chi_edu_colleges_val_label8.TabIndex = 2
+        Me.subeme_chi_edu_colleges_val_label8.Text = "大学等"
+        '
+        'subeme_chi_edu_college_val_det_btn8
+        '
+        Me.subeme_chi_edu_college_val_det_btn8.Location = New System.Drawing.Point(570, 18)
+        Me.subeme_chi_edu_college_val_det_btn8.Name = "subeme_chi_edu_college_val_det_btn8"
+        Me.subeme_chi_edu_college_val_det_btn8.Size = New System.Drawing.Size(40, 21)
+        Me.subeme_chi_edu_college_val_det_btn8.TabIndex = 3
+        Me.subeme_chi_edu_college_val_det_btn8.Text = "詳細"
+        Me.subeme_chi_edu_college_val_det_btn8.UseVisualStyleBackColor = True
+        '
+        'subeme_chi_edu_college_val_label8
+        '
+        Me.subeme_chi_edu_college_val_label8.AutoSize = True
+        Me.subeme_chi_edu_college_val_label8.Location = New System.Drawing.Point(510, 3)
+        Me.subeme_chi_edu_college_val_label8.Name = "subeme_chi_edu_college_val_label8"
+        Me.subeme_chi_edu_college_val_label8.Size = New System.Drawing.Size(100, 12)
+        Me.subeme_chi_edu_college_val_label8.TabIndex = 4
+        Me.subeme_chi_edu_college_val_label8.Text = "大学"
+        '
+        'subeme_chi_edu_high_val_det_btn8
+        '
+        Me.subeme_chi_edu_high_val_det_btn8.Location = New System.Drawing.Point(460, 18)
+        Me.subeme_chi_edu_high_val_det_btn8.Name = "subeme_chi_edu_high_val_det_btn8"
+        Me.subeme_chi_edu_high_val_det_btn8.Size = New System.Drawing.Size(40, 21)
+        Me.subeme_chi_edu_high_val_det_btn8.TabIndex = 5
+        Me.subeme_chi_edu_high_val_det_btn8.Text = "詳細"
+        Me.subeme_chi_edu_high_val_det_btn8.UseVisualStyleBackColor = True
+        '
+        'subeme_chi_edu_high_val_label8
+        '
+        Me.subeme_chi_edu_high_val_label8.AutoSize = True
+        Me.subeme_chi_edu_high_val_label8.Location = New System.Drawing.Point(400, 3)
+        Me.subeme_chi_edu_high_val_label8.Name = "subeme_chi_edu_high_val_label8"
+        Me.subeme_chi_edu_high_val_label8.Size = New System.Drawing.Size(100, 12)
+        Me.subeme_chi_edu_high_val_label8.TabIndex = 6
+        Me.subeme_chi_edu_high_val_label8.Text = "高校"
+        '
+        'subeme_chi_edu_mid_val_det_btn8
+        '
+        Me.subeme_chi_edu_mid_val_det_btn8.Location = New System.Drawing.Point(350, 18)
+        Me.subeme_chi_edu_mid_val_det_btn8.Name = "subeme_chi_edu_mid_val_det_btn8"
+        Me.subeme_chi_edu_mid_val_det_btn8.Size = New System.Drawing.Size(40, 21)
+        Me.subeme_chi_edu_mid_val_det_btn8.TabIndex = 7
+        Me.subeme_chi_edu_mid_val_det_btn8.Text = "詳細"
+        Me.subeme_chi_edu_mid_val_det_btn8.UseVisualStyleBackColor = True
+        '
+        'subeme_chi_edu_mid_val_label8
+        '
+        Me.subeme_chi_edu_mid_val_label8.AutoSize = True
+        Me.subeme_chi_edu_mid_val_label8.Location = New System.Drawing.Point(290, 3)
+        Me.subeme_chi_edu_mid_val_label8.Name = "subeme_chi_edu_mid_val_label8"
+        Me.subeme_chi_edu_mid_val_label8.Size = New System.Drawing.Size(100, 12)
+        Me.subeme_chi_edu_mid_val_label8.TabIndex = 8
+        Me.subeme_chi_edu_mid_val_label8.Text = "中学校"
+        '
+        'subeme_chi_edu_ele_val_det_btn8
+        '
+        Me.subeme_chi_edu_ele_val_det_btn8.Location = New System.Drawing.Point(240, 18)
+        Me.subeme_chi_edu_ele_val_det_btn8.Name = "subeme_chi_edu_ele_val_det_btn8"
+        Me.subeme_chi_edu_ele_val_det_btn8.Size = New System.Drawing.Size(40, 21)
+        Me.subeme_chi_edu_ele_val_det_btn8.TabIndex = 9
+        Me.subeme_chi_edu_ele_val_det_btn8.Text = "詳細"
+        Me.subeme_chi_edu_ele_val_det_btn8.UseVisualStyleBackColor = True
+        '
+        'subeme_chi_edu_ele_val_label8
+        '
+        Me.subeme_chi_edu_ele_val_label8.AutoSize = True
+        Me.subeme_chi_edu_ele_val_label8.Location = New System.Drawing.Point(180, 3)
+        Me.subeme_chi_edu_ele_val_label8.Name = "subeme_chi_edu_ele_val_label8"
+        Me.subeme_chi_edu_ele_val_label8.Size = New System.Drawing.Size(100, 12)
+        Me.subeme_chi_edu_ele_val_label8.TabIndex = 10
+        Me.subeme_chi_edu_ele_val_label8.Text = "小学校"
+        '
+        'subeme_chi_edu_kind_val_det_btn8
+        '
+        Me.subeme_chi_edu_kind_val_det_btn8.Location = New System.Drawing.Point(130, 18)
+        Me.subeme_chi_edu_kind_val_det_btn8.Name = "subeme_chi_edu_kind_val_det_btn8"
+        Me.subeme_chi_edu_kind_val_det_btn8.Size = New System.Drawing.Size(40, 21)
+        Me.subeme_chi_edu_kind_val_det_btn8.TabIndex = 11
+        Me.subeme_chi_edu_kind_val_det_btn8.Text = "詳細"
+        Me.subeme_chi_edu_kind_val_det_btn8.UseVisualStyleBackColor = True
+        '
+        'subeme_chi_edu_kind_val_label8
+        '
+        Me.subeme_chi_edu_kind_val_label8.AutoSize = True
+        Me.subeme_chi_edu_kind_val_label8.Location = New System.Drawing.Point(70, 3)
+        Me.subeme_chi_edu_kind_val_label8.Name = "subeme_chi_edu_kind_val_label8"
+        Me.subeme_chi_edu_kind_val_label8.Size = New System.Drawing.Size(100, 12)
+        Me.subeme_chi_edu_kind_val_label8.TabIndex = 12
+        Me.subeme_chi_edu_kind_val_label8.Text = "幼稚園"
+        '
+        'subeme_chi_edu_school_val_label8
+        '
+        Me.subeme_chi_edu_school_val_label8.AutoSize = True
+        Me.subeme_chi_edu_school_val_label8.Location = New System.Drawing.Point(5, 24)
+        Me.subeme_chi_edu_school_val_label8.Name = "subeme_chi_edu_school_val_label8"
+        Me.subeme_chi_edu_school_val_label8.Size = New System.Drawing.Size(60, 12)
+        Me.subeme_chi_edu_school_val_label8.TabIndex = 13
+        Me.subeme_chi_edu_school_val_label8.Text = "教育費"
+        '
+        'subeme_chi_edu_ele_school_val8
+        '
+        Me.subeme_chi_edu_ele_school_val8.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_8BindingSource, "ele_school_val", True))
+        Me.subeme_chi_edu_ele_school_val8.Location = New System.Drawing.Point(180, 19)
+        Me.subeme_chi_edu_ele_school_val8.Name = "subeme_chi_edu_ele_school_val8"
+        Me.subeme_chi_edu_ele_school_val8.Size = New System.Drawing.Size(58, 19)
+        Me.subeme_chi_edu_ele_school_val8.TabIndex = 14
+        '
+        'subeme_chi_edu_mid_school_val8
+        '
+        Me.subeme_chi_edu_mid_school_val8.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_8BindingSource, "mid_school_val", True))
+        Me.subeme_chi_edu_mid_school_val8.Location = New System.Drawing.Point(290, 19)
+        Me.subeme_chi_edu_mid_school_val8.Name = "subeme_chi_edu_mid_school_val8"
+        Me.subeme_chi_edu_mid_school_val8.Size = New System.Drawing.Size(58, 19)
+        Me.subeme_chi_edu_mid_school_val8.TabIndex = 15
+        '
+        'subeme_chi_edu_high_school_val8
+        '
+        Me.subeme_chi_edu_high_school_val8.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_8BindingSource, "high_school_val", True))
+        Me.subeme_chi_edu_high_school_val8.Location = New System.Drawing.Point(400, 19)
+        Me.subeme_chi_edu_high_school_val8.Name = "subeme_chi_edu_high_school_val8"
+        Me.subeme_chi_edu_high_school_val8.Size = New System.Drawing.Size(58, 19)
+        Me.subeme_chi_edu_high_school_val8.TabIndex = 16
+        '
+        'subeme_chi_edu_school_test_val_btn8
+        '
+        Me.subeme_chi_edu_school_test_val_btn8.Location = New System.Drawing.Point(620, 17)
+        Me.subeme_chi_edu_school_test_val_btn8.Name = "subeme_chi_edu_school_test_val_btn8"
+        Me.subeme_chi_edu_school_test_val_btn8.Size = New System.Drawing.Size(100, 23)
+        Me.subeme_chi_edu_school_test_val_btn8.TabIndex = 17
+        Me.subeme_chi_edu_school_test_val_btn8.Text = "教育費参考資料"
+        Me.subeme_chi_edu_school_test_val_btn8.UseVisualStyleBackColor = True
+        '
+        'subeme_chi_edu_school_type_panel8
+        '
+        Me.subeme_chi_edu_school_type_panel8.Controls.Add(Me.subeme_chi_edu_area_mno8)
+        Me.subeme_chi_edu_school_type_panel8.Controls.Add(Me.subeme_chi_edu_area_label8)
+        Me.subeme_chi_edu_school_type_panel8.Controls.Add(Me.subeme_chi_edu_study_mno8)
+        Me.subeme_chi_edu_school_type_panel8.Controls.Add(Me.subeme_chi_edu_colleges_label8)
+        Me.subeme_chi_edu_school_type_panel8.Controls.Add(Me.subeme_chi_edu_college_mno8)
+        Me.subeme_chi_edu_school_type_panel8.Controls.Add(Me.subeme_chi_edu_high_school_mno8)
+        Me.subeme_chi_edu_school_type_panel8.Controls.Add(Me.subeme_chi_edu_mid_school_mno8)
+        Me.subeme_chi_edu_school_type_panel8.Controls.Add(Me.subeme_chi_edu_ele_school_mno8)
+        Me.subeme_chi_edu_school_type_panel8.Controls.Add(Me.subeme_chi_edu_kind_school_mno8)
+        Me.subeme_chi_edu_school_type_panel8.Controls.Add(Me.subeme_chi_edu_school_type_label8)
+        Me.subeme_chi_edu_school_type_panel8.Controls.Add(Me.subeme_chi_edu_college_label8)
+        Me.subeme_chi_edu_school_type_panel8.Controls.Add(Me.subeme_chi_edu_high_school_label8)
+        Me.subeme_chi_edu_school_type_panel8.Controls.Add(Me.subeme_chi_edu_mid_school_label8)
+        Me.subeme_chi_edu_school_type_panel8.Controls.Add(Me.subeme_chi_edu_ele_school_label8)
+        Me.subeme_chi_edu_school_type_panel8.Controls.Add(Me.subeme_chi_edu_kind_school_label8)
+        Me.subeme_chi_edu_school_type_panel8.Location = New System.Drawing.Point(3, 26)
+        Me.subeme_chi_edu_school_type_panel8.Name = "subeme_chi_edu_school_type_panel8"
+        Me.subeme_chi_edu_school_type_panel8.Size = New System.Drawing.Size(941, 46)
+        Me.subeme_chi_edu_school_type_panel8.TabIndex = 10
+        '
+        'subeme_chi_edu_area_mno8
+        '
+        Me.subeme_chi_edu_area_mno8.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl2_8BindingSource, "area_mno", True))
+        Me.subeme_chi_edu_area_mno8.DataSource = Me.Areamst72BindingSource
+        Me.subeme_chi_edu_area_mno8.DisplayMember = "area_name"
+        Me.subeme_chi_edu_area_mno8.FormattingEnabled = True
+        Me.subeme_chi_edu_area_mno8.Location = New System.Drawing.Point(730, 19)
+        Me.subeme_chi_edu_area_mno8.Name = "subeme_chi_edu_area_mno8"
+        Me.subeme_chi_edu_area_mno8.Size = New System.Drawing.Size(100, 20)
+        Me.subeme_chi_edu_area_mno8.TabIndex = 0
+        Me.subeme_chi_edu_area_mno8.ValueMember = "area_name"
+        '
+        'subeme_chi_edu_area_label8
+        '
+        Me.subeme_chi_edu_area_label8.AutoSize = True
+        Me.subeme_chi_edu_area_label8.Location = New System.Drawing.Point(730, 3)
+        Me.subeme_chi_edu_area_label8.Name = "subeme_chi_edu_area_label8"
+        Me.subeme_chi_edu_area_label8.Size = New System.Drawing.Size(100, 12)
+        Me.subeme_chi_edu_area_label8.TabIndex = 1
+        Me.subeme_chi_edu_area_label8.Text = "住まい"
+        '
+        'subeme_chi_edu_study_mno8
+        '
+        Me.subeme_chi_edu_study_mno8.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl2_8BindingSource, "study_mno", True))
+        Me.subeme_chi_edu_study_mno8.DataSource = Me.Studymst72BindingSource
+        Me.subeme_chi_edu_study_mno8.DisplayMember = "study_name"
+        Me.subeme_chi_edu_study_mno8.FormattingEnabled = True
+        Me.subeme_chi_edu_study_mno8.Location = New System.Drawing.Point(620, 19)
+        Me.subeme_chi_edu_study_mno8.Name = "subeme_chi_edu_study_mno8"
+        Me.subeme_chi_edu_study_mno8.Size = New System.Drawing.Size(100, 20)
+        Me.subeme_chi_edu_study_mno8.TabIndex = 2
+        Me.subeme_chi_edu_study_mno8.ValueMember = "study_name"
+        '
+        'subeme_chi_edu_colleges_label8
+        '
+        Me.subeme_chi_edu_colleges_label8.AutoSize = True
+        Me.subeme_chi_edu_colleges_label8.Location = New System.Drawing.Point(620, 3)
+        Me.subeme_chi_edu_colleges_label8.Name = "subeme_chi_edu_colleges_label8"
+        Me.subeme_chi_edu_colleges_label8.Size = New System.Drawing.Size(100, 12)
+        Me.subeme_chi_edu_colleges_label8.TabIndex = 3
+        Me.subeme_chi_edu_colleges_label8.Text = "学部"
+        '
+        'subeme_chi_edu_college_mno8
+        '
+        Me.subeme_chi_edu_college_mno8.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl2_8BindingSource, "collenge_mno", True))
+        Me.subeme_chi_edu_college_mno8.DataSource = Me.Collengemst72BindingSource
+        Me.subeme_chi_edu_college_mno8.DisplayMember = "collenge_name"
+        Me.subeme_chi_edu_college_mno8.FormattingEnabled = True
+        Me.subeme_chi_edu_college_mno8.Location = New System.Drawing.Point(510, 19)
+        Me.subeme_chi_edu_college_mno8.Name = "subeme_chi_edu_college_mno8"
+        Me.subeme_chi_edu_college_mno8.Size = New System.Drawing.Size(100, 20)
+        Me.subeme_chi_edu_college_mno8.TabIndex = 4
+        Me.subeme_chi_edu_college_mno8.ValueMember = "collenge_name"
+        '
+        'subeme_chi_edu_high_school_mno8
+        '
+        Me.subeme_chi_edu_high_school_mno8.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl2_8BindingSource, "high_school_mno", True))
+        Me.subeme_chi_edu_high_school_mno8.DataSource = Me.Schoolmstse7BindingSource
+        Me.subeme_chi_edu_high_school_mno8.DisplayMember = "school_name"
+        Me.subeme_chi_edu_high_school_mno8.FormattingEnabled = True
+        Me.subeme_chi_edu_high_school_mno8.Location = New System.Drawing.Point(400, 19)
+        Me.subeme_chi_edu_high_school_mno8.Name = "subeme_chi_edu_high_school_mno8"
+        Me.subeme_chi_edu_high_school_mno8.Size = New System.Drawing.Size(100, 20)
+        Me.subeme_chi_edu_high_school_mno8.TabIndex = 5
+        Me.subeme_chi_edu_high_school_mno8.ValueMember = "school_name"
+        '
+        'subeme_chi_edu_mid_school_mno8
+        '
+        Me.subeme_chi_edu_mid_school_mno8.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl2_8BindingSource, "mid_school_mno", True))
+        Me.subeme_chi_edu_mid_school_mno8.DataSource = Me.Schoolmstse71BindingSource
+        Me.subeme_chi_edu_mid_school_mno8.DisplayMember = "school_name"
+        Me.subeme_chi_edu_mid_school_mno8.FormattingEnabled = True
+        Me.subeme_chi_edu_mid_school_mno8.Location = New System.Drawing.Point(290, 19)
+        Me.subeme_chi_edu_mid_school_mno8.Name = "subeme_chi_edu_mid_school_mno8"
+        Me.subeme_chi_edu_mid_school_mno8.Size = New System.Drawing.Size(100, 20)
+        Me.subeme_chi_edu_mid_school_mno8.TabIndex = 6
+        Me.subeme_chi_edu_mid_school_mno8.ValueMember = "school_name"
+        '
+        'subeme_chi_edu_ele_school_mno8
+        '
+        Me.subeme_chi_edu_ele_school_mno8.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl2_8BindingSource, "ele_school_mno", True))
+        Me.subeme_chi_edu_ele_school_mno8.DataSource = Me.Schoolmstse72BindingSource
+        Me.subeme_chi_edu_ele_school_mno8.DisplayMember = "school_name"
+        Me.subeme_chi_edu_ele_school_mno8.FormattingEnabled = True
+        Me.subeme_chi_edu_ele_school_mno8.Location = New System.Drawing.Point(180, 19)
+        Me.subeme_chi_edu_ele_school_mno8.Name = "subeme_chi_edu_ele_school_mno8"
+        Me.subeme_chi_edu_ele_school_mno8.Size = New System.Drawing.Size(100, 20)
+        Me.subeme_chi_edu_ele_school_mno8.TabIndex = 7
+        Me.subeme_chi_edu_ele_school_mno8.ValueMember = "school_name"
+        '
+        'subeme_chi_edu_kind_school_mno8
+        '
+        Me.subeme_chi_edu_kind_school_mno8.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl2_8BindingSource, "kind_school_mno", True))
+        Me.subeme_chi_edu_kind_school_mno8.DataSource = Me.Schoolmstse73BindingSource
+        Me.subeme_chi_edu_kind_school_mno8.DisplayMember = "school_name"
+        Me.subeme_chi_edu_kind_school_mno8.FormattingEnabled = True
+        Me.subeme_chi_edu_kind_school_mno8.Location = New System.Drawing.Point(70, 19)
+        Me.subeme_chi_edu_kind_school_mno8.Name = "subeme_chi_edu_kind_school_mno8"
+        Me.subeme_chi_edu_kind_school_mno8.Size = New System.Drawing.Size(100, 20)
+        Me.subeme_chi_edu_kind_school_mno8.TabIndex = 8
+        Me.subeme_chi_edu_kind_school_mno8.ValueMember = "school_name"
+        '
+        'subeme_chi_edu_school_type_label8
+        '
+        Me.subeme_chi_edu_school_type_label8.AutoSize = True
+        Me.subeme_chi_edu_school_type_label8.Location = New System.Drawing.Point(5, 24)
+        Me.subeme_chi_edu_school_type_label8.Name = "subeme_chi_edu_school_type_label8"
+        Me.subeme_chi_edu_school_type_label8.Size = New System.Drawing.Size(60, 12)
+        Me.subeme_chi_edu_school_type_label8.TabIndex = 9
+        Me.subeme_chi_edu_school_type_label8.Text = "学校種別"
+        '
+        'subeme_chi_edu_college_label8
+        '
+        Me.subeme_chi_edu_college_label8.AutoSize = True
+        Me.subeme_chi_edu_college_label8.Location = New System.Drawing.Point(510, 3)
+        Me.subeme_chi_edu_college_label8.Name = "subeme_chi_edu_college_label8"
+        Me.subeme_chi_edu_college_label8.Size = New System.Drawing.Size(100, 12)
+        Me.subeme_chi_edu_college_label8.TabIndex = 10
+        Me.subeme_chi_edu_college_label8.Text = "大学"
+        '
+        'subeme_chi_edu_high_school_label8
+        '
+        Me.subeme_chi_edu_high_school_label8.AutoSize = True
+        Me.subeme_chi_edu_high_school_label8.Location = New System.Drawing.Point(400, 3)
+        Me.subeme_chi_edu_high_school_label8.Name = "subeme_chi_edu_high_school_label8"
+        Me.subeme_chi_edu_high_school_label8.Size = New System.Drawing.Size(100, 12)
+        Me.subeme_chi_edu_high_school_label8.TabIndex = 11
+        Me.subeme_chi_edu_high_school_label8.Text = "高校"
+        '
+        'subeme_chi_edu_mid_school_label8
+        '
+        Me.subeme_chi_edu_mid_school_label8.AutoSize = True
+        Me.subeme_chi_edu_mid_school_label8.Location = New System.Drawing.Point(290, 3)
+        Me.subeme_chi_edu_mid_school_label8.Name = "subeme_chi_edu_mid_school_label8"
+        Me.subeme_chi_edu_mid_school_label8.Size = New System.Drawing.Size(100, 12)
+        Me.subeme_chi_edu_mid_school_label8.TabIndex = 12
+        Me.subeme_chi_edu_mid_school_label8.Text = "中学校"
+        '
+        'subeme_chi_edu_ele_school_label8
+        '
+        Me.subeme_chi_edu_ele_school_label8.AutoSize = True
+        Me.subeme_chi_edu_ele_school_label8.Location = New System.Drawing.Point(180, 3)
+        Me.subeme_chi_edu_ele_school_label8.Name = "subeme_chi_edu_ele_school_label8"
+        Me.subeme_chi_edu_ele_school_label8.Size = New System.Drawing.Size(100, 12)
+        Me.subeme_chi_edu_ele_school_label8.TabIndex = 13
+        Me.subeme_chi_edu_ele_school_label8.Text = "小学校"
+        '
+        'subeme_chi_edu_kind_school_label8
+        '
+        Me.subeme_chi_edu_kind_school_label8.AutoSize = True
+        Me.subeme_chi_edu_kind_school_label8.Location = New System.Drawing.Point(70, 3)
+        Me.subeme_chi_edu_kind_school_label8.Name = "subeme_chi_edu_kind_school_label8"
+        Me.subeme_chi_edu_kind_school_label8.Size = New System.Drawing.Size(100, 12)
+        Me.subeme_chi_edu_kind_school_label8.TabIndex = 14
+        Me.subeme_chi_edu_kind_school_label8.Text = "幼稚園"
+        '
+        'subeme_chi_edu_all_val_panel8
+        '
+        Me.subeme_chi_edu_all_val_panel8.Controls.Add(Me.subeme_chi_edu_all_vals_label8)
+        Me.subeme_chi_edu_all_val_panel8.Controls.Add(Me.subeme_chi_edu_all_val_label8)
+        Me.subeme_chi_edu_all_val_panel8.Controls.Add(Me.subeme_chi_edu_all_upval_label8)
+        Me.subeme_chi_edu_all_val_panel8.Location = New System.Drawing.Point(851, 74)
+        Me.subeme_chi_edu_all_val_panel8.Name = "subeme_chi_edu_all_val_panel8"
+        Me.subeme_chi_edu_all_val_panel8.Size = New System.Drawing.Size(91, 46)
+        Me.subeme_chi_edu_all_val_panel8.TabIndex = 11
+        '
+        'subeme_chi_edu_all_vals_label8
+        '
+        Me.subeme_chi_edu_all_vals_label8.AutoSize = True
+        Me.subeme_chi_edu_all_vals_label8.Location = New System.Drawing.Point(3, 3)
+        Me.subeme_chi_edu_all_vals_label8.Name = "subeme_chi_edu_all_vals_label8"
+        Me.subeme_chi_edu_all_vals_label8.Size = New System.Drawing.Size(60, 12)
+        Me.subeme_chi_edu_all_vals_label8.TabIndex = 0
+        Me.subeme_chi_edu_all_vals_label8.Text = "合計金額"
+        '
+        'subeme_chi_edu_all_val_label8
+        '
+        Me.subeme_chi_edu_all_val_label8.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_8BindingSource, "all_val", True))
+        Me.subeme_chi_edu_all_val_label8.Location = New System.Drawing.Point(3, 17)
+        Me.subeme_chi_edu_all_val_label8.Name = "subeme_chi_edu_all_val_label8"
+        Me.subeme_chi_edu_all_val_label8.Size = New System.Drawing.Size(80, 12)
+        Me.subeme_chi_edu_all_val_label8.TabIndex = 1
+        '
+        'subeme_chi_edu_all_upval_label8
+        '
+        Me.subeme_chi_edu_all_upval_label8.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_8BindingSource, "upall_val", True))
+        Me.subeme_chi_edu_all_upval_label8.Location = New System.Drawing.Point(3, 30)
+        Me.subeme_chi_edu_all_upval_label8.Name = "subeme_chi_edu_all_upval_label8"
+        Me.subeme_chi_edu_all_upval_label8.Size = New System.Drawing.Size(80, 12)
+        Me.subeme_chi_edu_all_upval_label8.TabIndex = 2
         '
         'subeme_child_edu_all_panel
         '
         Me.subeme_child_edu_all_panel.Controls.Add(Me.subeme_child_edu_all_label)
         Me.subeme_child_edu_all_panel.Controls.Add(Me.subeme_child_edu_all_text)
+        Me.subeme_child_edu_all_panel.Dock = System.Windows.Forms.DockStyle.Top
         Me.subeme_child_edu_all_panel.Location = New System.Drawing.Point(6, 1062)
         Me.subeme_child_edu_all_panel.Name = "subeme_child_edu_all_panel"
         Me.subeme_child_edu_all_panel.Size = New System.Drawing.Size(202, 29)
@@ -8015,6 +8133,7 @@ Partial Class Form1
         'subeme_child_mar_panel
         '
         Me.subeme_child_mar_panel.Controls.Add(Me.subeme_child_mar_group)
+        Me.subeme_child_mar_panel.Dock = System.Windows.Forms.DockStyle.Top
         Me.subeme_child_mar_panel.Location = New System.Drawing.Point(3, 1118)
         Me.subeme_child_mar_panel.Name = "subeme_child_mar_panel"
         Me.subeme_child_mar_panel.Size = New System.Drawing.Size(969, 221)
@@ -8063,7 +8182,7 @@ Partial Class Form1
         Me.subemechildmar_fsno_colum.HeaderText = "お子様"
         Me.subemechildmar_fsno_colum.Name = "subemechildmar_fsno_colum"
         Me.subemechildmar_fsno_colum.ValueMember = "fam_name"
-        Me.subemechildmar_fsno_colum.Width = 60
+        Me.subemechildmar_fsno_colum.Width = 90
         '
         'subemechildmar_hopeaidage_colum
         '
@@ -8515,8 +8634,9 @@ Partial Class Form1
         'maininc_durable_goods_group
         '
         Me.maininc_durable_goods_group.Controls.Add(Me.maininc_durable_goods_chk)
-        Me.maininc_durable_goods_group.Controls.Add(Me.maininc_durable_goods_chg)
+        Me.maininc_durable_goods_group.Controls.Add(Me.maininc_durable_goods_chg_label)
         Me.maininc_durable_goods_group.Controls.Add(Me.maininc_durable_goods_chg_combo)
+        Me.maininc_durable_goods_group.Controls.Add(Me.maininc_durable_goods_chg)
         Me.maininc_durable_goods_group.Controls.Add(Me.maininc_durable_goods_datalist)
         Me.maininc_durable_goods_group.Controls.Add(Me.maininc_durable_goods_all_panel)
         Me.maininc_durable_goods_group.Location = New System.Drawing.Point(3, 3)
@@ -8537,13 +8657,14 @@ Partial Class Form1
         Me.maininc_durable_goods_chk.Text = "該当なし"
         Me.maininc_durable_goods_chk.UseVisualStyleBackColor = True
         '
-        'maininc_durable_goods_chg
+        'maininc_durable_goods_chg_label
         '
-        Me.maininc_durable_goods_chg.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Emergencypattbl2BindingSource, "durable_goods_val", True))
-        Me.maininc_durable_goods_chg.Location = New System.Drawing.Point(77, 18)
-        Me.maininc_durable_goods_chg.Name = "maininc_durable_goods_chg"
-        Me.maininc_durable_goods_chg.Size = New System.Drawing.Size(90, 19)
-        Me.maininc_durable_goods_chg.TabIndex = 1
+        Me.maininc_durable_goods_chg_label.AutoSize = True
+        Me.maininc_durable_goods_chg_label.Location = New System.Drawing.Point(77, 22)
+        Me.maininc_durable_goods_chg_label.Name = "maininc_durable_goods_chg_label"
+        Me.maininc_durable_goods_chg_label.Size = New System.Drawing.Size(26, 12)
+        Me.maininc_durable_goods_chg_label.TabIndex = 1
+        Me.maininc_durable_goods_chg_label.Text = "変更"
         '
         'maininc_durable_goods_chg_combo
         '
@@ -8551,11 +8672,19 @@ Partial Class Form1
         Me.maininc_durable_goods_chg_combo.DataSource = Me.Changemst6BindingSource
         Me.maininc_durable_goods_chg_combo.DisplayMember = "change_name"
         Me.maininc_durable_goods_chg_combo.FormattingEnabled = True
-        Me.maininc_durable_goods_chg_combo.Location = New System.Drawing.Point(173, 18)
+        Me.maininc_durable_goods_chg_combo.Location = New System.Drawing.Point(105, 18)
         Me.maininc_durable_goods_chg_combo.Name = "maininc_durable_goods_chg_combo"
         Me.maininc_durable_goods_chg_combo.Size = New System.Drawing.Size(100, 20)
         Me.maininc_durable_goods_chg_combo.TabIndex = 2
         Me.maininc_durable_goods_chg_combo.ValueMember = "change_name"
+        '
+        'maininc_durable_goods_chg
+        '
+        Me.maininc_durable_goods_chg.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Emergencypattbl2BindingSource, "durable_goods_val", True))
+        Me.maininc_durable_goods_chg.Location = New System.Drawing.Point(211, 18)
+        Me.maininc_durable_goods_chg.Name = "maininc_durable_goods_chg"
+        Me.maininc_durable_goods_chg.Size = New System.Drawing.Size(90, 19)
+        Me.maininc_durable_goods_chg.TabIndex = 3
         '
         'maininc_durable_goods_datalist
         '
@@ -8567,7 +8696,7 @@ Partial Class Form1
         Me.maininc_durable_goods_datalist.Name = "maininc_durable_goods_datalist"
         Me.maininc_durable_goods_datalist.RowTemplate.Height = 21
         Me.maininc_durable_goods_datalist.Size = New System.Drawing.Size(951, 130)
-        Me.maininc_durable_goods_datalist.TabIndex = 3
+        Me.maininc_durable_goods_datalist.TabIndex = 4
         '
         'mainincdurablegoods_name_colum
         '
@@ -8653,7 +8782,7 @@ Partial Class Form1
         Me.maininc_durable_goods_all_panel.Location = New System.Drawing.Point(6, 176)
         Me.maininc_durable_goods_all_panel.Name = "maininc_durable_goods_all_panel"
         Me.maininc_durable_goods_all_panel.Size = New System.Drawing.Size(190, 29)
-        Me.maininc_durable_goods_all_panel.TabIndex = 4
+        Me.maininc_durable_goods_all_panel.TabIndex = 5
         '
         'maininc_durable_goods_all_label
         '
@@ -8691,8 +8820,9 @@ Partial Class Form1
         'maininc_leisure_group
         '
         Me.maininc_leisure_group.Controls.Add(Me.maininc_leisure_chk)
-        Me.maininc_leisure_group.Controls.Add(Me.maininc_leisure_chg)
+        Me.maininc_leisure_group.Controls.Add(Me.maininc_leisure_chg_label)
         Me.maininc_leisure_group.Controls.Add(Me.maininc_leisure_chg_combo)
+        Me.maininc_leisure_group.Controls.Add(Me.maininc_leisure_chg)
         Me.maininc_leisure_group.Controls.Add(Me.maininc_leisure_datalist)
         Me.maininc_leisure_group.Controls.Add(Me.maininc_leisure_all_panel)
         Me.maininc_leisure_group.Location = New System.Drawing.Point(3, 3)
@@ -8713,13 +8843,14 @@ Partial Class Form1
         Me.maininc_leisure_chk.Text = "該当なし"
         Me.maininc_leisure_chk.UseVisualStyleBackColor = True
         '
-        'maininc_leisure_chg
+        'maininc_leisure_chg_label
         '
-        Me.maininc_leisure_chg.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Emergencypattbl2BindingSource, "leisure_val", True))
-        Me.maininc_leisure_chg.Location = New System.Drawing.Point(77, 18)
-        Me.maininc_leisure_chg.Name = "maininc_leisure_chg"
-        Me.maininc_leisure_chg.Size = New System.Drawing.Size(90, 19)
-        Me.maininc_leisure_chg.TabIndex = 1
+        Me.maininc_leisure_chg_label.AutoSize = True
+        Me.maininc_leisure_chg_label.Location = New System.Drawing.Point(77, 22)
+        Me.maininc_leisure_chg_label.Name = "maininc_leisure_chg_label"
+        Me.maininc_leisure_chg_label.Size = New System.Drawing.Size(26, 12)
+        Me.maininc_leisure_chg_label.TabIndex = 1
+        Me.maininc_leisure_chg_label.Text = "変更"
         '
         'maininc_leisure_chg_combo
         '
@@ -8727,11 +8858,19 @@ Partial Class Form1
         Me.maininc_leisure_chg_combo.DataSource = Me.Changemst7BindingSource
         Me.maininc_leisure_chg_combo.DisplayMember = "change_name"
         Me.maininc_leisure_chg_combo.FormattingEnabled = True
-        Me.maininc_leisure_chg_combo.Location = New System.Drawing.Point(173, 18)
+        Me.maininc_leisure_chg_combo.Location = New System.Drawing.Point(105, 18)
         Me.maininc_leisure_chg_combo.Name = "maininc_leisure_chg_combo"
         Me.maininc_leisure_chg_combo.Size = New System.Drawing.Size(100, 20)
         Me.maininc_leisure_chg_combo.TabIndex = 2
         Me.maininc_leisure_chg_combo.ValueMember = "change_name"
+        '
+        'maininc_leisure_chg
+        '
+        Me.maininc_leisure_chg.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Emergencypattbl2BindingSource, "leisure_val", True))
+        Me.maininc_leisure_chg.Location = New System.Drawing.Point(211, 18)
+        Me.maininc_leisure_chg.Name = "maininc_leisure_chg"
+        Me.maininc_leisure_chg.Size = New System.Drawing.Size(90, 19)
+        Me.maininc_leisure_chg.TabIndex = 3
         '
         'maininc_leisure_datalist
         '
@@ -8743,7 +8882,7 @@ Partial Class Form1
         Me.maininc_leisure_datalist.Name = "maininc_leisure_datalist"
         Me.maininc_leisure_datalist.RowTemplate.Height = 21
         Me.maininc_leisure_datalist.Size = New System.Drawing.Size(951, 130)
-        Me.maininc_leisure_datalist.TabIndex = 3
+        Me.maininc_leisure_datalist.TabIndex = 4
         '
         'mainincleisure_name_colum
         '
@@ -8829,7 +8968,7 @@ Partial Class Form1
         Me.maininc_leisure_all_panel.Location = New System.Drawing.Point(6, 176)
         Me.maininc_leisure_all_panel.Name = "maininc_leisure_all_panel"
         Me.maininc_leisure_all_panel.Size = New System.Drawing.Size(202, 29)
-        Me.maininc_leisure_all_panel.TabIndex = 4
+        Me.maininc_leisure_all_panel.TabIndex = 5
         '
         'maininc_leisure_all_label
         '
@@ -8867,8 +9006,9 @@ Partial Class Form1
         'maininc_second_life_group
         '
         Me.maininc_second_life_group.Controls.Add(Me.maininc_second_life_chk)
-        Me.maininc_second_life_group.Controls.Add(Me.maininc_second_life_chg)
+        Me.maininc_second_life_group.Controls.Add(Me.maininc_second_life_chg_label)
         Me.maininc_second_life_group.Controls.Add(Me.maininc_second_life_chg_combo)
+        Me.maininc_second_life_group.Controls.Add(Me.maininc_second_life_chg)
         Me.maininc_second_life_group.Controls.Add(Me.maininc_second_life_datalist)
         Me.maininc_second_life_group.Controls.Add(Me.maininc_second_life_all_panel)
         Me.maininc_second_life_group.Location = New System.Drawing.Point(3, 3)
@@ -8889,13 +9029,14 @@ Partial Class Form1
         Me.maininc_second_life_chk.Text = "該当なし"
         Me.maininc_second_life_chk.UseVisualStyleBackColor = True
         '
-        'maininc_second_life_chg
+        'maininc_second_life_chg_label
         '
-        Me.maininc_second_life_chg.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Emergencypattbl2BindingSource, "second_life_val", True))
-        Me.maininc_second_life_chg.Location = New System.Drawing.Point(77, 18)
-        Me.maininc_second_life_chg.Name = "maininc_second_life_chg"
-        Me.maininc_second_life_chg.Size = New System.Drawing.Size(90, 19)
-        Me.maininc_second_life_chg.TabIndex = 1
+        Me.maininc_second_life_chg_label.AutoSize = True
+        Me.maininc_second_life_chg_label.Location = New System.Drawing.Point(77, 22)
+        Me.maininc_second_life_chg_label.Name = "maininc_second_life_chg_label"
+        Me.maininc_second_life_chg_label.Size = New System.Drawing.Size(26, 12)
+        Me.maininc_second_life_chg_label.TabIndex = 1
+        Me.maininc_second_life_chg_label.Text = "変更"
         '
         'maininc_second_life_chg_combo
         '
@@ -8903,11 +9044,19 @@ Partial Class Form1
         Me.maininc_second_life_chg_combo.DataSource = Me.Changemst8BindingSource
         Me.maininc_second_life_chg_combo.DisplayMember = "change_name"
         Me.maininc_second_life_chg_combo.FormattingEnabled = True
-        Me.maininc_second_life_chg_combo.Location = New System.Drawing.Point(173, 18)
+        Me.maininc_second_life_chg_combo.Location = New System.Drawing.Point(105, 18)
         Me.maininc_second_life_chg_combo.Name = "maininc_second_life_chg_combo"
         Me.maininc_second_life_chg_combo.Size = New System.Drawing.Size(100, 20)
         Me.maininc_second_life_chg_combo.TabIndex = 2
         Me.maininc_second_life_chg_combo.ValueMember = "change_name"
+        '
+        'maininc_second_life_chg
+        '
+        Me.maininc_second_life_chg.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Emergencypattbl2BindingSource, "second_life_val", True))
+        Me.maininc_second_life_chg.Location = New System.Drawing.Point(211, 18)
+        Me.maininc_second_life_chg.Name = "maininc_second_life_chg"
+        Me.maininc_second_life_chg.Size = New System.Drawing.Size(90, 19)
+        Me.maininc_second_life_chg.TabIndex = 3
         '
         'maininc_second_life_datalist
         '
@@ -8919,7 +9068,7 @@ Partial Class Form1
         Me.maininc_second_life_datalist.Name = "maininc_second_life_datalist"
         Me.maininc_second_life_datalist.RowTemplate.Height = 21
         Me.maininc_second_life_datalist.Size = New System.Drawing.Size(951, 130)
-        Me.maininc_second_life_datalist.TabIndex = 3
+        Me.maininc_second_life_datalist.TabIndex = 4
         '
         'mainincsecondlife_yutoristartage_colum
         '
@@ -8977,7 +9126,7 @@ Partial Class Form1
         Me.maininc_second_life_all_panel.Location = New System.Drawing.Point(6, 176)
         Me.maininc_second_life_all_panel.Name = "maininc_second_life_all_panel"
         Me.maininc_second_life_all_panel.Size = New System.Drawing.Size(214, 29)
-        Me.maininc_second_life_all_panel.TabIndex = 4
+        Me.maininc_second_life_all_panel.TabIndex = 5
         '
         'maininc_second_life_all_label
         '
@@ -9150,161 +9299,6 @@ Partial Class Form1
         Me.maininc_arrd_found_c1_all_panel.Name = "maininc_arrd_found_c1_all_panel"
         Me.maininc_arrd_found_c1_all_panel.Size = New System.Drawing.Size(250, 29)
         Me.maininc_arrd_found_c1_all_panel.TabIndex = 6
-        '
-        'maininc_arrd_found_c1_all_label
-        '
-        Me.maininc_arrd_found_c1_all_label.AutoSize = True
-        Me.maininc_arrd_found_c1_all_label.Location = New System.Drawing.Point(3, 7)
-        Me.maininc_arrd_found_c1_all_label.Name = "maininc_arrd_found_c1_all_label"
-        Me.maininc_arrd_found_c1_all_label.Size = New System.Drawing.Size(146, 12)
-        Me.maininc_arrd_found_c1_all_label.TabIndex = 0
-        Me.maininc_arrd_found_c1_all_label.Text = "介護にまつわる費用１合計"
-        '
-        'maininc_arrd_found_c1_all
-        '
-        Me.maininc_arrd_found_c1_all.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Arrdfoundtbl2BindingSource, "care_val1", True))
-        Me.maininc_arrd_found_c1_all.Location = New System.Drawing.Point(151, 3)
-        Me.maininc_arrd_found_c1_all.Name = "maininc_arrd_found_c1_all"
-        Me.maininc_arrd_found_c1_all.ReadOnly = True
-        Me.maininc_arrd_found_c1_all.Size = New System.Drawing.Size(90, 19)
-        Me.maininc_arrd_found_c1_all.TabIndex = 1
-        '
-        'maininc_arrd_found_c2_panel
-        '
-        Me.maininc_arrd_found_c2_panel.Controls.Add(Me.maininc_arrd_found_c2_group)
-        Me.maininc_arrd_found_c2_panel.Location = New System.Drawing.Point(3, 1082)
-        Me.maininc_arrd_found_c2_panel.Name = "maininc_arrd_found_c2_panel"
-        Me.maininc_arrd_found_c2_panel.Size = New System.Drawing.Size(969, 58)
-        Me.maininc_arrd_found_c2_panel.TabIndex = 10
-        '
-        'maininc_arrd_found_c2_group
-        '
-        Me.maininc_arrd_found_c2_group.Controls.Add(Me.maininc_arrd_found_c2_chk)
-        Me.maininc_arrd_found_c2_group.Controls.Add(Me.maininc_arrd_found_c2_combo)
-        Me.maininc_arrd_found_c2_group.Controls.Add(Me.maininc_arrd_found_c2)
-        Me.maininc_arrd_found_c2_group.Location = New System.Drawing.Point(3, 3)
-        Me.maininc_arrd_found_c2_group.Name = "maininc_arrd_found_c2_group"
-        Me.maininc_arrd_found_c2_group.Size = New System.Drawing.Size(963, 48)
-        Me.maininc_arrd_found_c2_group.TabIndex = 0
-        Me.maininc_arrd_found_c2_group.TabStop = False
-        Me.maininc_arrd_found_c2_group.Text = " 介護にまつわる費用２ "
-        '
-        'maininc_arrd_found_c2_chk
-        '
-        Me.maininc_arrd_found_c2_chk.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Emergencypattbl2BindingSource, "arrd_found_c2_chk", True))
-        Me.maininc_arrd_found_c2_chk.AutoSize = True
-        Me.maininc_arrd_found_c2_chk.Location = New System.Drawing.Point(6, 20)
-        Me.maininc_arrd_found_c2_chk.Name = "maininc_arrd_found_c2_chk"
-        Me.maininc_arrd_found_c2_chk.Size = New System.Drawing.Size(65, 16)
-        Me.maininc_arrd_found_c2_chk.TabIndex = 0
-        Me.maininc_arrd_found_c2_chk.Text = "該当なし"
-        Me.maininc_arrd_found_c2_chk.UseVisualStyleBackColor = True
-        '
-        'maininc_arrd_found_c2_combo
-        '
-        Me.maininc_arrd_found_c2_combo.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Arrdfoundtbl2BindingSource, "care_exist2", True))
-        Me.maininc_arrd_found_c2_combo.DataSource = Me.Preparamst4BindingSource
-        Me.maininc_arrd_found_c2_combo.DisplayMember = "prepara_name"
-        Me.maininc_arrd_found_c2_combo.FormattingEnabled = True
-        Me.maininc_arrd_found_c2_combo.Location = New System.Drawing.Point(77, 18)
-        Me.maininc_arrd_found_c2_combo.Name = "maininc_arrd_found_c2_combo"
-        Me.maininc_arrd_found_c2_combo.Size = New System.Drawing.Size(100, 20)
-        Me.maininc_arrd_found_c2_combo.TabIndex = 1
-        Me.maininc_arrd_found_c2_combo.ValueMember = "prepara_name"
-        '
-        'maininc_arrd_found_c2
-        '
-        Me.maininc_arrd_found_c2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Arrdfoundtbl2BindingSource, "care_val2", True))
-        Me.maininc_arrd_found_c2.Location = New System.Drawing.Point(183, 18)
-        Me.maininc_arrd_found_c2.Name = "maininc_arrd_found_c2"
-        Me.maininc_arrd_found_c2.Size = New System.Drawing.Size(90, 19)
-        Me.maininc_arrd_found_c2.TabIndex = 2
-        '
-        'maininc_child_lifeeve_tab
-        '
-        Me.maininc_child_lifeeve_tab.Controls.Add(Me.maininc_child_lifeeve_panel)
-        Me.maininc_child_lifeeve_tab.Location = New System.Drawing.Point(4, 22)
-        Me.maininc_child_lifeeve_tab.Name = "maininc_child_lifeeve_tab"
-        Me.maininc_child_lifeeve_tab.Size = New System.Drawing.Size(1000, 474)
-        Me.maininc_child_lifeeve_tab.TabIndex = 11
-        Me.maininc_child_lifeeve_tab.Text = "本就労不能　お子様"
-        Me.maininc_child_lifeeve_tab.UseVisualStyleBackColor = True
-        '
-        'maininc_child_lifeeve_panel
-        '
-        Me.maininc_child_lifeeve_panel.Controls.Add(Me.maininc_child_edu_panel)
-        Me.maininc_child_lifeeve_panel.Controls.Add(Me.maininc_child_mar_panel)
-        Me.maininc_child_lifeeve_panel.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.maininc_child_lifeeve_panel.AutoScroll = True
-        Me.maininc_child_lifeeve_panel.Name = "maininc_child_lifeeve_panel"
-        Me.maininc_child_lifeeve_panel.TabIndex = 0
-        '
-        'maininc_child_edu_panel
-        '
-        Me.maininc_child_edu_panel.Controls.Add(Me.maininc_child_edu_group)
-        Me.maininc_child_edu_panel.Location = New System.Drawing.Point(3, 3)
-        Me.maininc_child_edu_panel.Name = "maininc_child_edu_panel"
-        Me.maininc_child_edu_panel.Size = New System.Drawing.Size(969, 1111)
-        Me.maininc_child_edu_panel.TabIndex = 0
-        '
-        'maininc_child_edu_group
-        '
-        Me.maininc_child_edu_group.Controls.Add(Me.maininc_child_edu_chk)
-        Me.maininc_child_edu_group.Controls.Add(Me.maininc_child_edu_kind_att_label)
-        Me.maininc_child_edu_group.Controls.Add(Me.maininc_chi_edu7)
-        Me.maininc_child_edu_group.Controls.Add(Me.maininc_chi_edu8)
-        Me.maininc_child_edu_group.Controls.Add(Me.maininc_chi_edu6)
-        Me.maininc_child_edu_group.Controls.Add(Me.maininc_chi_edu5)
-        Me.maininc_child_edu_group.Controls.Add(Me.maininc_chi_edu4)
-        Me.maininc_child_edu_group.Controls.Add(Me.maininc_chi_edu3)
-        Me.maininc_child_edu_group.Controls.Add(Me.maininc_chi_edu2)
-        Me.maininc_child_edu_group.Controls.Add(Me.maininc_chi_edu1)
-        Me.maininc_child_edu_group.Controls.Add(Me.maininc_child_edu_all_panel)
-        Me.maininc_child_edu_group.Location = New System.Drawing.Point(3, 3)
-        Me.maininc_child_edu_group.Name = "maininc_child_edu_group"
-        Me.maininc_child_edu_group.Size = New System.Drawing.Size(963, 1101)
-        Me.maininc_child_edu_group.TabIndex = 0
-        Me.maininc_child_edu_group.TabStop = False
-        Me.maininc_child_edu_group.Text = " お子様の教育 "
-        '
-        'maininc_child_edu_chk
-        '
-        Me.maininc_child_edu_chk.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Emergencypattbl2BindingSource, "child_edu_chk", True))
-        Me.maininc_child_edu_chk.AutoSize = True
-        Me.maininc_child_edu_chk.Location = New System.Drawing.Point(6, 20)
-        Me.maininc_child_edu_chk.Name = "maininc_child_edu_chk"
-        Me.maininc_child_edu_chk.Size = New System.Drawing.Size(65, 16)
-        Me.maininc_child_edu_chk.TabIndex = 0
-        Me.maininc_child_edu_chk.Text = "該当なし"
-        Me.maininc_child_edu_chk.UseVisualStyleBackColor = True
-        '
-        'maininc_child_edu_kind_att_label
-        '
-        Me.maininc_child_edu_kind_att_label.AutoSize = True
-        Me.maininc_child_edu_kind_att_label.Location = New System.Drawing.Point(77, 22)
-        Me.maininc_child_edu_kind_att_label.Name = "maininc_child_edu_kind_att_label"
-        Me.maininc_child_edu_kind_att_label.Size = New System.Drawing.Size(290, 12)
-        Me.maininc_child_edu_kind_att_label.TabIndex = 1
-        Me.maininc_child_edu_kind_att_label.Text = "※幼稚園から大学までの教育費を入力してください。"
-        '
-        'maininc_chi_edu7
-        '
-        Me.maininc_chi_edu7.Controls.Add(Me.maininc_chi_edu_grade_label7)
-        Me.maininc_chi_edu7.Controls.Add(Me.maininc_chi_edu_year_label7)
-        Me.maininc_chi_edu7.Controls.Add(Me.maininc_chi_edu_year_text7)
-        Me.maininc_chi_edu7.Controls.Add(Me.maininc_chi_edu_status_label7)
-        Me.maininc_chi_edu7.Controls.Add(Me.maininc_chi_edu_status_combo7)
-        Me.maininc_chi_edu7.Controls.Add(Me.maininc_chi_edu_fs_age_label7)
-        Me.maininc_chi_edu7.Controls.Add(Me.maininc_chi_edu_age_label7)
-        Me.maininc_chi_edu7.Controls.Add(Me.maininc_chi_edu_fsno_label7)
-        Me.maininc_chi_edu7.Controls.Add(Me.maininc_chi_edu_fsno_text7)
-        Me.maininc_chi_edu7.Controls.Add(Me.maininc_chi_edu_school_val_panel7)
-        Me.maininc_chi_edu7.Controls.Add(Me.maininc_chi_edu_school_type_panel7)
-        Me.maininc_chi_edu7.Controls.Add(Me.maininc_chi_edu_all_val_panel7)
-        Me.maininc_chi_edu7.Location = New System.Drawing.Point(6, 38)
-        Me.maininc_chi_edu7.Name = "maininc_chi_edu7"
-        Me.maininc_chi_edu7.Size = New System.Drawing.Size(951, 124)
-        Me.maininc_chi_edu7.TabIndex = 2
     End Sub
 
 End Class

@@ -7,6 +7,3122 @@ Partial Class Form1
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponentPart4()
         '
+        'maininc_arrd_found_c1_all_label
+        '
+        Me.maininc_arrd_found_c1_all_label.AutoSize = True
+        Me.maininc_arrd_found_c1_all_label.Location = New System.Drawing.Point(3, 7)
+        Me.maininc_arrd_found_c1_all_label.Name = "maininc_arrd_found_c1_all_label"
+        Me.maininc_arrd_found_c1_all_label.Size = New System.Drawing.Size(146, 12)
+        Me.maininc_arrd_found_c1_all_label.TabIndex = 0
+        Me.maininc_arrd_found_c1_all_label.Text = "介護にまつわる費用１合計"
+        '
+        'maininc_arrd_found_c1_all
+        '
+        Me.maininc_arrd_found_c1_all.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Arrdfoundtbl2BindingSource, "care_val1", True))
+        Me.maininc_arrd_found_c1_all.Location = New System.Drawing.Point(151, 3)
+        Me.maininc_arrd_found_c1_all.Name = "maininc_arrd_found_c1_all"
+        Me.maininc_arrd_found_c1_all.ReadOnly = True
+        Me.maininc_arrd_found_c1_all.Size = New System.Drawing.Size(90, 19)
+        Me.maininc_arrd_found_c1_all.TabIndex = 1
+        '
+        'maininc_arrd_found_c2_panel
+        '
+        Me.maininc_arrd_found_c2_panel.Controls.Add(Me.maininc_arrd_found_c2_group)
+        Me.maininc_arrd_found_c2_panel.Location = New System.Drawing.Point(3, 1082)
+        Me.maininc_arrd_found_c2_panel.Name = "maininc_arrd_found_c2_panel"
+        Me.maininc_arrd_found_c2_panel.Size = New System.Drawing.Size(969, 58)
+        Me.maininc_arrd_found_c2_panel.TabIndex = 10
+        '
+        'maininc_arrd_found_c2_group
+        '
+        Me.maininc_arrd_found_c2_group.Controls.Add(Me.maininc_arrd_found_c2_chk)
+        Me.maininc_arrd_found_c2_group.Controls.Add(Me.maininc_arrd_found_c2_combo)
+        Me.maininc_arrd_found_c2_group.Controls.Add(Me.maininc_arrd_found_c2)
+        Me.maininc_arrd_found_c2_group.Location = New System.Drawing.Point(3, 3)
+        Me.maininc_arrd_found_c2_group.Name = "maininc_arrd_found_c2_group"
+        Me.maininc_arrd_found_c2_group.Size = New System.Drawing.Size(963, 48)
+        Me.maininc_arrd_found_c2_group.TabIndex = 0
+        Me.maininc_arrd_found_c2_group.TabStop = False
+        Me.maininc_arrd_found_c2_group.Text = " 介護にまつわる費用２ "
+        '
+        'maininc_arrd_found_c2_chk
+        '
+        Me.maininc_arrd_found_c2_chk.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Emergencypattbl2BindingSource, "arrd_found_c2_chk", True))
+        Me.maininc_arrd_found_c2_chk.AutoSize = True
+        Me.maininc_arrd_found_c2_chk.Location = New System.Drawing.Point(6, 20)
+        Me.maininc_arrd_found_c2_chk.Name = "maininc_arrd_found_c2_chk"
+        Me.maininc_arrd_found_c2_chk.Size = New System.Drawing.Size(65, 16)
+        Me.maininc_arrd_found_c2_chk.TabIndex = 0
+        Me.maininc_arrd_found_c2_chk.Text = "該当なし"
+        Me.maininc_arrd_found_c2_chk.UseVisualStyleBackColor = True
+        '
+        'maininc_arrd_found_c2_combo
+        '
+        Me.maininc_arrd_found_c2_combo.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Arrdfoundtbl2BindingSource, "care_exist2", True))
+        Me.maininc_arrd_found_c2_combo.DataSource = Me.Preparamst4BindingSource
+        Me.maininc_arrd_found_c2_combo.DisplayMember = "prepara_name"
+        Me.maininc_arrd_found_c2_combo.FormattingEnabled = True
+        Me.maininc_arrd_found_c2_combo.Location = New System.Drawing.Point(77, 18)
+        Me.maininc_arrd_found_c2_combo.Name = "maininc_arrd_found_c2_combo"
+        Me.maininc_arrd_found_c2_combo.Size = New System.Drawing.Size(100, 20)
+        Me.maininc_arrd_found_c2_combo.TabIndex = 1
+        Me.maininc_arrd_found_c2_combo.ValueMember = "prepara_name"
+        '
+        'maininc_arrd_found_c2
+        '
+        Me.maininc_arrd_found_c2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Arrdfoundtbl2BindingSource, "care_val2", True))
+        Me.maininc_arrd_found_c2.Location = New System.Drawing.Point(183, 18)
+        Me.maininc_arrd_found_c2.Name = "maininc_arrd_found_c2"
+        Me.maininc_arrd_found_c2.Size = New System.Drawing.Size(90, 19)
+        Me.maininc_arrd_found_c2.TabIndex = 2
+        '
+        'maininc_child_lifeeve_tab
+        '
+        Me.maininc_child_lifeeve_tab.Controls.Add(Me.maininc_child_lifeeve_panel)
+        Me.maininc_child_lifeeve_tab.Location = New System.Drawing.Point(4, 22)
+        Me.maininc_child_lifeeve_tab.Name = "maininc_child_lifeeve_tab"
+        Me.maininc_child_lifeeve_tab.Size = New System.Drawing.Size(1000, 474)
+        Me.maininc_child_lifeeve_tab.TabIndex = 11
+        Me.maininc_child_lifeeve_tab.Text = "本就労不能　お子様"
+        Me.maininc_child_lifeeve_tab.UseVisualStyleBackColor = True
+        '
+        'maininc_child_lifeeve_panel
+        '
+        Me.maininc_child_lifeeve_panel.Controls.Add(Me.maininc_child_mar_panel)
+        Me.maininc_child_lifeeve_panel.Controls.Add(Me.maininc_child_edu_panel)
+        Me.maininc_child_lifeeve_panel.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.maininc_child_lifeeve_panel.AutoScroll = True
+        Me.maininc_child_lifeeve_panel.Name = "maininc_child_lifeeve_panel"
+        Me.maininc_child_lifeeve_panel.TabIndex = 0
+        '
+        'maininc_child_edu_panel
+        '
+        Me.maininc_child_edu_panel.AutoSize = True
+        Me.maininc_child_edu_panel.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
+        Me.maininc_child_edu_panel.Controls.Add(Me.maininc_child_edu_group)
+        Me.maininc_child_edu_panel.Dock = System.Windows.Forms.DockStyle.Top
+        Me.maininc_child_edu_panel.Location = New System.Drawing.Point(3, 3)
+        Me.maininc_child_edu_panel.Name = "maininc_child_edu_panel"
+        Me.maininc_child_edu_panel.Padding = New System.Windows.Forms.Padding(3, 3, 3, 3)
+        Me.maininc_child_edu_panel.Size = New System.Drawing.Size(969, 1111)
+        Me.maininc_child_edu_panel.TabIndex = 0
+        '
+        'maininc_child_edu_group
+        '
+        Me.maininc_child_edu_group.AutoSize = True
+        Me.maininc_child_edu_group.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
+        Me.maininc_child_edu_group.Controls.Add(Me.maininc_child_edu_chk)
+        Me.maininc_child_edu_group.Controls.Add(Me.maininc_child_edu_kind_att_label)
+        Me.maininc_child_edu_group.Controls.Add(Me.maininc_child_edu_all_panel)
+        Me.maininc_child_edu_group.Controls.Add(Me.maininc_chi_edu8)
+        Me.maininc_child_edu_group.Controls.Add(Me.maininc_chi_edu7)
+        Me.maininc_child_edu_group.Controls.Add(Me.maininc_chi_edu6)
+        Me.maininc_child_edu_group.Controls.Add(Me.maininc_chi_edu5)
+        Me.maininc_child_edu_group.Controls.Add(Me.maininc_chi_edu4)
+        Me.maininc_child_edu_group.Controls.Add(Me.maininc_chi_edu3)
+        Me.maininc_child_edu_group.Controls.Add(Me.maininc_chi_edu2)
+        Me.maininc_child_edu_group.Controls.Add(Me.maininc_chi_edu1)
+        Me.maininc_child_edu_group.Dock = System.Windows.Forms.DockStyle.Top
+        Me.maininc_child_edu_group.Location = New System.Drawing.Point(3, 3)
+        Me.maininc_child_edu_group.Name = "maininc_child_edu_group"
+        Me.maininc_child_edu_group.Padding = New System.Windows.Forms.Padding(6, 25, 6, 6)
+        Me.maininc_child_edu_group.Size = New System.Drawing.Size(963, 1101)
+        Me.maininc_child_edu_group.TabIndex = 0
+        Me.maininc_child_edu_group.TabStop = False
+        Me.maininc_child_edu_group.Text = " お子様の教育 "
+        '
+        'maininc_child_edu_chk
+        '
+        Me.maininc_child_edu_chk.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Emergencypattbl2BindingSource, "child_edu_chk", True))
+        Me.maininc_child_edu_chk.AutoSize = True
+        Me.maininc_child_edu_chk.Location = New System.Drawing.Point(6, 20)
+        Me.maininc_child_edu_chk.Name = "maininc_child_edu_chk"
+        Me.maininc_child_edu_chk.Size = New System.Drawing.Size(65, 16)
+        Me.maininc_child_edu_chk.TabIndex = 0
+        Me.maininc_child_edu_chk.Text = "該当なし"
+        Me.maininc_child_edu_chk.UseVisualStyleBackColor = True
+        '
+        'maininc_child_edu_kind_att_label
+        '
+        Me.maininc_child_edu_kind_att_label.AutoSize = True
+        Me.maininc_child_edu_kind_att_label.Location = New System.Drawing.Point(77, 22)
+        Me.maininc_child_edu_kind_att_label.Name = "maininc_child_edu_kind_att_label"
+        Me.maininc_child_edu_kind_att_label.Size = New System.Drawing.Size(290, 12)
+        Me.maininc_child_edu_kind_att_label.TabIndex = 1
+        Me.maininc_child_edu_kind_att_label.Text = "※幼稚園から大学までの教育費を入力してください。"
+        '
+        'maininc_chi_edu1
+        '
+        Me.maininc_chi_edu1.Controls.Add(Me.maininc_chi_edu_grade_label1)
+        Me.maininc_chi_edu1.Controls.Add(Me.maininc_chi_edu_year_label1)
+        Me.maininc_chi_edu1.Controls.Add(Me.maininc_chi_edu_year_text1)
+        Me.maininc_chi_edu1.Controls.Add(Me.maininc_chi_edu_status_label1)
+        Me.maininc_chi_edu1.Controls.Add(Me.maininc_chi_edu_status_combo1)
+        Me.maininc_chi_edu1.Controls.Add(Me.maininc_chi_edu_fs_age_label1)
+        Me.maininc_chi_edu1.Controls.Add(Me.maininc_chi_edu_age_label1)
+        Me.maininc_chi_edu1.Controls.Add(Me.maininc_chi_edu_fsno_label1)
+        Me.maininc_chi_edu1.Controls.Add(Me.maininc_chi_edu_fsno_text1)
+        Me.maininc_chi_edu1.Controls.Add(Me.maininc_chi_edu_school_type_panel1)
+        Me.maininc_chi_edu1.Controls.Add(Me.maininc_chi_edu_school_val_panel1)
+        Me.maininc_chi_edu1.Controls.Add(Me.maininc_chi_edu_all_val_panel1)
+        Me.maininc_chi_edu1.Dock = System.Windows.Forms.DockStyle.Top
+        Me.maininc_chi_edu1.Location = New System.Drawing.Point(6, 38)
+        Me.maininc_chi_edu1.Name = "maininc_chi_edu1"
+        Me.maininc_chi_edu1.Size = New System.Drawing.Size(951, 124)
+        Me.maininc_chi_edu1.TabIndex = 2
+        '
+        'maininc_chi_edu_grade_label1
+        '
+        Me.maininc_chi_edu_grade_label1.AutoSize = True
+        Me.maininc_chi_edu_grade_label1.Location = New System.Drawing.Point(413, 8)
+        Me.maininc_chi_edu_grade_label1.Name = "maininc_chi_edu_grade_label1"
+        Me.maininc_chi_edu_grade_label1.Size = New System.Drawing.Size(30, 12)
+        Me.maininc_chi_edu_grade_label1.TabIndex = 0
+        Me.maininc_chi_edu_grade_label1.Text = "年生"
+        '
+        'maininc_chi_edu_year_label1
+        '
+        Me.maininc_chi_edu_year_label1.AutoSize = True
+        Me.maininc_chi_edu_year_label1.Location = New System.Drawing.Point(351, 8)
+        Me.maininc_chi_edu_year_label1.Name = "maininc_chi_edu_year_label1"
+        Me.maininc_chi_edu_year_label1.Size = New System.Drawing.Size(30, 12)
+        Me.maininc_chi_edu_year_label1.TabIndex = 1
+        Me.maininc_chi_edu_year_label1.Text = "学年"
+        '
+        'maininc_chi_edu_year_text1
+        '
+        Me.maininc_chi_edu_year_text1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_1BindingSource, "sch_status_grade", True))
+        Me.maininc_chi_edu_year_text1.Location = New System.Drawing.Point(387, 8)
+        Me.maininc_chi_edu_year_text1.Name = "maininc_chi_edu_year_text1"
+        Me.maininc_chi_edu_year_text1.Size = New System.Drawing.Size(20, 12)
+        Me.maininc_chi_edu_year_text1.TabIndex = 2
+        '
+        'maininc_chi_edu_status_label1
+        '
+        Me.maininc_chi_edu_status_label1.AutoSize = True
+        Me.maininc_chi_edu_status_label1.Location = New System.Drawing.Point(229, 8)
+        Me.maininc_chi_edu_status_label1.Name = "maininc_chi_edu_status_label1"
+        Me.maininc_chi_edu_status_label1.Size = New System.Drawing.Size(50, 12)
+        Me.maininc_chi_edu_status_label1.TabIndex = 3
+        Me.maininc_chi_edu_status_label1.Text = "就学状況"
+        '
+        'maininc_chi_edu_status_combo1
+        '
+        Me.maininc_chi_edu_status_combo1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_1BindingSource, "sch_status_mno", True))
+        Me.maininc_chi_edu_status_combo1.Location = New System.Drawing.Point(285, 8)
+        Me.maininc_chi_edu_status_combo1.Name = "maininc_chi_edu_status_combo1"
+        Me.maininc_chi_edu_status_combo1.Size = New System.Drawing.Size(60, 12)
+        Me.maininc_chi_edu_status_combo1.TabIndex = 4
+        '
+        'maininc_chi_edu_fs_age_label1
+        '
+        Me.maininc_chi_edu_fs_age_label1.AutoSize = True
+        Me.maininc_chi_edu_fs_age_label1.Location = New System.Drawing.Point(183, 8)
+        Me.maininc_chi_edu_fs_age_label1.Name = "maininc_chi_edu_fs_age_label1"
+        Me.maininc_chi_edu_fs_age_label1.Size = New System.Drawing.Size(40, 12)
+        Me.maininc_chi_edu_fs_age_label1.TabIndex = 5
+        '
+        'maininc_chi_edu_age_label1
+        '
+        Me.maininc_chi_edu_age_label1.AutoSize = True
+        Me.maininc_chi_edu_age_label1.Location = New System.Drawing.Point(147, 8)
+        Me.maininc_chi_edu_age_label1.Name = "maininc_chi_edu_age_label1"
+        Me.maininc_chi_edu_age_label1.Size = New System.Drawing.Size(30, 12)
+        Me.maininc_chi_edu_age_label1.TabIndex = 6
+        Me.maininc_chi_edu_age_label1.Text = "年齢"
+        '
+        'maininc_chi_edu_fsno_label1
+        '
+        Me.maininc_chi_edu_fsno_label1.AutoSize = True
+        Me.maininc_chi_edu_fsno_label1.Location = New System.Drawing.Point(5, 8)
+        Me.maininc_chi_edu_fsno_label1.Name = "maininc_chi_edu_fsno_label1"
+        Me.maininc_chi_edu_fsno_label1.Size = New System.Drawing.Size(40, 12)
+        Me.maininc_chi_edu_fsno_label1.TabIndex = 7
+        Me.maininc_chi_edu_fsno_label1.Text = "お子様"
+        '
+        'maininc_chi_edu_fsno_text1
+        '
+        Me.maininc_chi_edu_fsno_text1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_1BindingSource, "child_edu_fs_no", True))
+        Me.maininc_chi_edu_fsno_text1.Location = New System.Drawing.Point(51, 8)
+        Me.maininc_chi_edu_fsno_text1.Name = "maininc_chi_edu_fsno_text1"
+        Me.maininc_chi_edu_fsno_text1.Size = New System.Drawing.Size(90, 12)
+        Me.maininc_chi_edu_fsno_text1.TabIndex = 8
+        '
+        'maininc_chi_edu_school_type_panel1
+        '
+        Me.maininc_chi_edu_school_type_panel1.Controls.Add(Me.maininc_chi_edu_area_mno1)
+        Me.maininc_chi_edu_school_type_panel1.Controls.Add(Me.maininc_chi_edu_area_label1)
+        Me.maininc_chi_edu_school_type_panel1.Controls.Add(Me.maininc_chi_edu_study_mno1)
+        Me.maininc_chi_edu_school_type_panel1.Controls.Add(Me.maininc_chi_edu_colleges_label1)
+        Me.maininc_chi_edu_school_type_panel1.Controls.Add(Me.maininc_chi_edu_college_mno1)
+        Me.maininc_chi_edu_school_type_panel1.Controls.Add(Me.maininc_chi_edu_high_school_mno1)
+        Me.maininc_chi_edu_school_type_panel1.Controls.Add(Me.maininc_chi_edu_mid_school_mno1)
+        Me.maininc_chi_edu_school_type_panel1.Controls.Add(Me.maininc_chi_edu_ele_school_mno1)
+        Me.maininc_chi_edu_school_type_panel1.Controls.Add(Me.maininc_chi_edu_kind_school_mno1)
+        Me.maininc_chi_edu_school_type_panel1.Controls.Add(Me.maininc_chi_edu_school_type_label1)
+        Me.maininc_chi_edu_school_type_panel1.Controls.Add(Me.maininc_chi_edu_college_label1)
+        Me.maininc_chi_edu_school_type_panel1.Controls.Add(Me.maininc_chi_edu_high_school_label1)
+        Me.maininc_chi_edu_school_type_panel1.Controls.Add(Me.maininc_chi_edu_mid_school_label1)
+        Me.maininc_chi_edu_school_type_panel1.Controls.Add(Me.maininc_chi_edu_ele_school_label1)
+        Me.maininc_chi_edu_school_type_panel1.Controls.Add(Me.maininc_chi_edu_kind_school_label1)
+        Me.maininc_chi_edu_school_type_panel1.Location = New System.Drawing.Point(3, 26)
+        Me.maininc_chi_edu_school_type_panel1.Name = "maininc_chi_edu_school_type_panel1"
+        Me.maininc_chi_edu_school_type_panel1.Size = New System.Drawing.Size(941, 46)
+        Me.maininc_chi_edu_school_type_panel1.TabIndex = 9
+        '
+        'maininc_chi_edu_area_mno1
+        '
+        Me.maininc_chi_edu_area_mno1.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_1BindingSource, "area_mno", True))
+        Me.maininc_chi_edu_area_mno1.DataSource = Me.Areamst3BindingSource1
+        Me.maininc_chi_edu_area_mno1.DisplayMember = "area_name"
+        Me.maininc_chi_edu_area_mno1.FormattingEnabled = True
+        Me.maininc_chi_edu_area_mno1.Location = New System.Drawing.Point(730, 19)
+        Me.maininc_chi_edu_area_mno1.Name = "maininc_chi_edu_area_mno1"
+        Me.maininc_chi_edu_area_mno1.Size = New System.Drawing.Size(100, 20)
+        Me.maininc_chi_edu_area_mno1.TabIndex = 0
+        Me.maininc_chi_edu_area_mno1.ValueMember = "area_name"
+        '
+        'maininc_chi_edu_area_label1
+        '
+        Me.maininc_chi_edu_area_label1.AutoSize = True
+        Me.maininc_chi_edu_area_label1.Location = New System.Drawing.Point(730, 3)
+        Me.maininc_chi_edu_area_label1.Name = "maininc_chi_edu_area_label1"
+        Me.maininc_chi_edu_area_label1.Size = New System.Drawing.Size(100, 12)
+        Me.maininc_chi_edu_area_label1.TabIndex = 1
+        Me.maininc_chi_edu_area_label1.Text = "住まい"
+        '
+        'maininc_chi_edu_study_mno1
+        '
+        Me.maininc_chi_edu_study_mno1.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_1BindingSource, "study_mno", True))
+        Me.maininc_chi_edu_study_mno1.DataSource = Me.Studymst3BindingSource1
+        Me.maininc_chi_edu_study_mno1.DisplayMember = "study_name"
+        Me.maininc_chi_edu_study_mno1.FormattingEnabled = True
+        Me.maininc_chi_edu_study_mno1.Location = New System.Drawing.Point(620, 19)
+        Me.maininc_chi_edu_study_mno1.Name = "maininc_chi_edu_study_mno1"
+        Me.maininc_chi_edu_study_mno1.Size = New System.Drawing.Size(100, 20)
+        Me.maininc_chi_edu_study_mno1.TabIndex = 2
+        Me.maininc_chi_edu_study_mno1.ValueMember = "study_name"
+        '
+        'maininc_chi_edu_colleges_label1
+        '
+        Me.maininc_chi_edu_colleges_label1.AutoSize = True
+        Me.maininc_chi_edu_colleges_label1.Location = New System.Drawing.Point(620, 3)
+        Me.maininc_chi_edu_colleges_label1.Name = "maininc_chi_edu_colleges_label1"
+        Me.maininc_chi_edu_colleges_label1.Size = New System.Drawing.Size(100, 12)
+        Me.maininc_chi_edu_colleges_label1.TabIndex = 3
+        Me.maininc_chi_edu_colleges_label1.Text = "学部"
+        '
+        'maininc_chi_edu_college_mno1
+        '
+        Me.maininc_chi_edu_college_mno1.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_1BindingSource, "collenge_mno", True))
+        Me.maininc_chi_edu_college_mno1.DataSource = Me.Collengemst3BindingSource1
+        Me.maininc_chi_edu_college_mno1.DisplayMember = "collenge_name"
+        Me.maininc_chi_edu_college_mno1.FormattingEnabled = True
+        Me.maininc_chi_edu_college_mno1.Location = New System.Drawing.Point(510, 19)
+        Me.maininc_chi_edu_college_mno1.Name = "maininc_chi_edu_college_mno1"
+        Me.maininc_chi_edu_college_mno1.Size = New System.Drawing.Size(100, 20)
+        Me.maininc_chi_edu_college_mno1.TabIndex = 4
+        Me.maininc_chi_edu_college_mno1.ValueMember = "collenge_name"
+        '
+        'maininc_chi_edu_high_school_mno1
+        '
+        Me.maininc_chi_edu_high_school_mno1.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_1BindingSource, "high_school_mno", True))
+        Me.maininc_chi_edu_high_school_mno1.DataSource = Me.SchoolmstmiBindingSource
+        Me.maininc_chi_edu_high_school_mno1.DisplayMember = "school_name"
+        Me.maininc_chi_edu_high_school_mno1.FormattingEnabled = True
+        Me.maininc_chi_edu_high_school_mno1.Location = New System.Drawing.Point(400, 19)
+        Me.maininc_chi_edu_high_school_mno1.Name = "maininc_chi_edu_high_school_mno1"
+        Me.maininc_chi_edu_high_school_mno1.Size = New System.Drawing.Size(100, 20)
+        Me.maininc_chi_edu_high_school_mno1.TabIndex = 5
+        Me.maininc_chi_edu_high_school_mno1.ValueMember = "school_name"
+        '
+        'maininc_chi_edu_mid_school_mno1
+        '
+        Me.maininc_chi_edu_mid_school_mno1.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_1BindingSource, "mid_school_mno", True))
+        Me.maininc_chi_edu_mid_school_mno1.DataSource = Me.Schoolmstmi1BindingSource1
+        Me.maininc_chi_edu_mid_school_mno1.DisplayMember = "school_name"
+        Me.maininc_chi_edu_mid_school_mno1.FormattingEnabled = True
+        Me.maininc_chi_edu_mid_school_mno1.Location = New System.Drawing.Point(290, 19)
+        Me.maininc_chi_edu_mid_school_mno1.Name = "maininc_chi_edu_mid_school_mno1"
+        Me.maininc_chi_edu_mid_school_mno1.Size = New System.Drawing.Size(100, 20)
+        Me.maininc_chi_edu_mid_school_mno1.TabIndex = 6
+        Me.maininc_chi_edu_mid_school_mno1.ValueMember = "school_name"
+        '
+        'maininc_chi_edu_ele_school_mno1
+        '
+        Me.maininc_chi_edu_ele_school_mno1.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_1BindingSource, "ele_school_mno", True))
+        Me.maininc_chi_edu_ele_school_mno1.DataSource = Me.Schoolmstmi2BindingSource1
+        Me.maininc_chi_edu_ele_school_mno1.DisplayMember = "school_name"
+        Me.maininc_chi_edu_ele_school_mno1.FormattingEnabled = True
+        Me.maininc_chi_edu_ele_school_mno1.Location = New System.Drawing.Point(180, 19)
+        Me.maininc_chi_edu_ele_school_mno1.Name = "maininc_chi_edu_ele_school_mno1"
+        Me.maininc_chi_edu_ele_school_mno1.Size = New System.Drawing.Size(100, 20)
+        Me.maininc_chi_edu_ele_school_mno1.TabIndex = 7
+        Me.maininc_chi_edu_ele_school_mno1.ValueMember = "school_name"
+        '
+        'maininc_chi_edu_kind_school_mno1
+        '
+        Me.maininc_chi_edu_kind_school_mno1.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_1BindingSource, "kind_school_mno", True))
+        Me.maininc_chi_edu_kind_school_mno1.DataSource = Me.Schoolmstmi3BindingSource1
+        Me.maininc_chi_edu_kind_school_mno1.DisplayMember = "school_name"
+        Me.maininc_chi_edu_kind_school_mno1.FormattingEnabled = True
+        Me.maininc_chi_edu_kind_school_mno1.Location = New System.Drawing.Point(70, 19)
+        Me.maininc_chi_edu_kind_school_mno1.Name = "maininc_chi_edu_kind_school_mno1"
+        Me.maininc_chi_edu_kind_school_mno1.Size = New System.Drawing.Size(100, 20)
+        Me.maininc_chi_edu_kind_school_mno1.TabIndex = 8
+        Me.maininc_chi_edu_kind_school_mno1.ValueMember = "school_name"
+        '
+        'maininc_chi_edu_school_type_label1
+        '
+        Me.maininc_chi_edu_school_type_label1.AutoSize = True
+        Me.maininc_chi_edu_school_type_label1.Location = New System.Drawing.Point(5, 24)
+        Me.maininc_chi_edu_school_type_label1.Name = "maininc_chi_edu_school_type_label1"
+        Me.maininc_chi_edu_school_type_label1.Size = New System.Drawing.Size(60, 12)
+        Me.maininc_chi_edu_school_type_label1.TabIndex = 9
+        Me.maininc_chi_edu_school_type_label1.Text = "学校種別"
+        '
+        'maininc_chi_edu_college_label1
+        '
+        Me.maininc_chi_edu_college_label1.AutoSize = True
+        Me.maininc_chi_edu_college_label1.Location = New System.Drawing.Point(510, 3)
+        Me.maininc_chi_edu_college_label1.Name = "maininc_chi_edu_college_label1"
+        Me.maininc_chi_edu_college_label1.Size = New System.Drawing.Size(100, 12)
+        Me.maininc_chi_edu_college_label1.TabIndex = 10
+        Me.maininc_chi_edu_college_label1.Text = "大学"
+        '
+        'maininc_chi_edu_high_school_label1
+        '
+        Me.maininc_chi_edu_high_school_label1.AutoSize = True
+        Me.maininc_chi_edu_high_school_label1.Location = New System.Drawing.Point(400, 3)
+        Me.maininc_chi_edu_high_school_label1.Name = "maininc_chi_edu_high_school_label1"
+        Me.maininc_chi_edu_high_school_label1.Size = New System.Drawing.Size(100, 12)
+        Me.maininc_chi_edu_high_school_label1.TabIndex = 11
+        Me.maininc_chi_edu_high_school_label1.Text = "高校"
+        '
+        'maininc_chi_edu_mid_school_label1
+        '
+        Me.maininc_chi_edu_mid_school_label1.AutoSize = True
+        Me.maininc_chi_edu_mid_school_label1.Location = New System.Drawing.Point(290, 3)
+        Me.maininc_chi_edu_mid_school_label1.Name = "maininc_chi_edu_mid_school_label1"
+        Me.maininc_chi_edu_mid_school_label1.Size = New System.Drawing.Size(100, 12)
+        Me.maininc_chi_edu_mid_school_label1.TabIndex = 12
+        Me.maininc_chi_edu_mid_school_label1.Text = "中学校"
+        '
+        'maininc_chi_edu_ele_school_label1
+        '
+        Me.maininc_chi_edu_ele_school_label1.AutoSize = True
+        Me.maininc_chi_edu_ele_school_label1.Location = New System.Drawing.Point(180, 3)
+        Me.maininc_chi_edu_ele_school_label1.Name = "maininc_chi_edu_ele_school_label1"
+        Me.maininc_chi_edu_ele_school_label1.Size = New System.Drawing.Size(100, 12)
+        Me.maininc_chi_edu_ele_school_label1.TabIndex = 13
+        Me.maininc_chi_edu_ele_school_label1.Text = "小学校"
+        '
+        'maininc_chi_edu_kind_school_label1
+        '
+        Me.maininc_chi_edu_kind_school_label1.AutoSize = True
+        Me.maininc_chi_edu_kind_school_label1.Location = New System.Drawing.Point(70, 3)
+        Me.maininc_chi_edu_kind_school_label1.Name = "maininc_chi_edu_kind_school_label1"
+        Me.maininc_chi_edu_kind_school_label1.Size = New System.Drawing.Size(100, 12)
+        Me.maininc_chi_edu_kind_school_label1.TabIndex = 14
+        Me.maininc_chi_edu_kind_school_label1.Text = "幼稚園"
+        '
+        'maininc_chi_edu_school_val_panel1
+        '
+        Me.maininc_chi_edu_school_val_panel1.Controls.Add(Me.maininc_chi_edu_high_val_det_btn1)
+        Me.maininc_chi_edu_school_val_panel1.Controls.Add(Me.maininc_chi_edu_high_val_label1)
+        Me.maininc_chi_edu_school_val_panel1.Controls.Add(Me.maininc_chi_edu_mid_val_det_btn1)
+        Me.maininc_chi_edu_school_val_panel1.Controls.Add(Me.maininc_chi_edu_mid_val_label1)
+        Me.maininc_chi_edu_school_val_panel1.Controls.Add(Me.maininc_chi_edu_ele_val_det_btn1)
+        Me.maininc_chi_edu_school_val_panel1.Controls.Add(Me.maininc_chi_edu_ele_val_label1)
+        Me.maininc_chi_edu_school_val_panel1.Controls.Add(Me.maininc_chi_edu_kind_val_det_btn1)
+        Me.maininc_chi_edu_school_val_panel1.Controls.Add(Me.maininc_chi_edu_kind_val_label1)
+        Me.maininc_chi_edu_school_val_panel1.Controls.Add(Me.maininc_chi_edu_school_val_label1)
+        Me.maininc_chi_edu_school_val_panel1.Controls.Add(Me.maininc_chi_edu_kind_school_val1)
+        Me.maininc_chi_edu_school_val_panel1.Controls.Add(Me.maininc_chi_edu_colleges_val_label1)
+        Me.maininc_chi_edu_school_val_panel1.Controls.Add(Me.maininc_chi_edu_college_val_det_btn1)
+        Me.maininc_chi_edu_school_val_panel1.Controls.Add(Me.maininc_chi_edu_college_val_label1)
+        Me.maininc_chi_edu_school_val_panel1.Controls.Add(Me.maininc_chi_edu_ele_school_val1)
+        Me.maininc_chi_edu_school_val_panel1.Controls.Add(Me.maininc_chi_edu_high_school_val1)
+        Me.maininc_chi_edu_school_val_panel1.Controls.Add(Me.maininc_chi_edu_mid_school_val1)
+        Me.maininc_chi_edu_school_val_panel1.Controls.Add(Me.maininc_chi_edu_college_school_val1)
+        Me.maininc_chi_edu_school_val_panel1.Controls.Add(Me.maininc_chi_edu_school_test_val_btn1)
+        Me.maininc_chi_edu_school_val_panel1.Location = New System.Drawing.Point(3, 74)
+        Me.maininc_chi_edu_school_val_panel1.Name = "maininc_chi_edu_school_val_panel1"
+        Me.maininc_chi_edu_school_val_panel1.Size = New System.Drawing.Size(845, 46)
+        Me.maininc_chi_edu_school_val_panel1.TabIndex = 10
+        '
+        'maininc_chi_edu_high_val_det_btn1
+        '
+        Me.maininc_chi_edu_high_val_det_btn1.Location = New System.Drawing.Point(460, 18)
+        Me.maininc_chi_edu_high_val_det_btn1.Name = "maininc_chi_edu_high_val_det_btn1"
+        Me.maininc_chi_edu_high_val_det_btn1.Size = New System.Drawing.Size(40, 21)
+        Me.maininc_chi_edu_high_val_det_btn1.TabIndex = 0
+        Me.maininc_chi_edu_high_val_det_btn1.Text = "詳細"
+        Me.maininc_chi_edu_high_val_det_btn1.UseVisualStyleBackColor = True
+        '
+        'maininc_chi_edu_high_val_label1
+        '
+        Me.maininc_chi_edu_high_val_label1.AutoSize = True
+        Me.maininc_chi_edu_high_val_label1.Location = New System.Drawing.Point(400, 3)
+        Me.maininc_chi_edu_high_val_label1.Name = "maininc_chi_edu_high_val_label1"
+        Me.maininc_chi_edu_high_val_label1.Size = New System.Drawing.Size(100, 12)
+        Me.maininc_chi_edu_high_val_label1.TabIndex = 1
+        Me.maininc_chi_edu_high_val_label1.Text = "高校"
+        '
+        'maininc_chi_edu_mid_val_det_btn1
+        '
+        Me.maininc_chi_edu_mid_val_det_btn1.Location = New System.Drawing.Point(350, 18)
+        Me.maininc_chi_edu_mid_val_det_btn1.Name = "maininc_chi_edu_mid_val_det_btn1"
+        Me.maininc_chi_edu_mid_val_det_btn1.Size = New System.Drawing.Size(40, 21)
+        Me.maininc_chi_edu_mid_val_det_btn1.TabIndex = 2
+        Me.maininc_chi_edu_mid_val_det_btn1.Text = "詳細"
+        Me.maininc_chi_edu_mid_val_det_btn1.UseVisualStyleBackColor = True
+        '
+        'maininc_chi_edu_mid_val_label1
+        '
+        Me.maininc_chi_edu_mid_val_label1.AutoSize = True
+        Me.maininc_chi_edu_mid_val_label1.Location = New System.Drawing.Point(290, 3)
+        Me.maininc_chi_edu_mid_val_label1.Name = "maininc_chi_edu_mid_val_label1"
+        Me.maininc_chi_edu_mid_val_label1.Size = New System.Drawing.Size(100, 12)
+        Me.maininc_chi_edu_mid_val_label1.TabIndex = 3
+        Me.maininc_chi_edu_mid_val_label1.Text = "中学校"
+        '
+        'maininc_chi_edu_ele_val_det_btn1
+        '
+        Me.maininc_chi_edu_ele_val_det_btn1.Location = New System.Drawing.Point(240, 18)
+        Me.maininc_chi_edu_ele_val_det_btn1.Name = "maininc_chi_edu_ele_val_det_btn1"
+        Me.maininc_chi_edu_ele_val_det_btn1.Size = New System.Drawing.Size(40, 21)
+        Me.maininc_chi_edu_ele_val_det_btn1.TabIndex = 4
+        Me.maininc_chi_edu_ele_val_det_btn1.Text = "詳細"
+        Me.maininc_chi_edu_ele_val_det_btn1.UseVisualStyleBackColor = True
+        '
+        'maininc_chi_edu_ele_val_label1
+        '
+        Me.maininc_chi_edu_ele_val_label1.AutoSize = True
+        Me.maininc_chi_edu_ele_val_label1.Location = New System.Drawing.Point(180, 3)
+        Me.maininc_chi_edu_ele_val_label1.Name = "maininc_chi_edu_ele_val_label1"
+        Me.maininc_chi_edu_ele_val_label1.Size = New System.Drawing.Size(100, 12)
+        Me.maininc_chi_edu_ele_val_label1.TabIndex = 5
+        Me.maininc_chi_edu_ele_val_label1.Text = "小学校"
+        '
+        'maininc_chi_edu_kind_val_det_btn1
+        '
+        Me.maininc_chi_edu_kind_val_det_btn1.Location = New System.Drawing.Point(130, 18)
+        Me.maininc_chi_edu_kind_val_det_btn1.Name = "maininc_chi_edu_kind_val_det_btn1"
+        Me.maininc_chi_edu_kind_val_det_btn1.Size = New System.Drawing.Size(40, 21)
+        Me.maininc_chi_edu_kind_val_det_btn1.TabIndex = 6
+        Me.maininc_chi_edu_kind_val_det_btn1.Text = "詳細"
+        Me.maininc_chi_edu_kind_val_det_btn1.UseVisualStyleBackColor = True
+        '
+        'maininc_chi_edu_kind_val_label1
+        '
+        Me.maininc_chi_edu_kind_val_label1.AutoSize = True
+        Me.maininc_chi_edu_kind_val_label1.Location = New System.Drawing.Point(70, 3)
+        Me.maininc_chi_edu_kind_val_label1.Name = "maininc_chi_edu_kind_val_label1"
+        Me.maininc_chi_edu_kind_val_label1.Size = New System.Drawing.Size(100, 12)
+        Me.maininc_chi_edu_kind_val_label1.TabIndex = 7
+        Me.maininc_chi_edu_kind_val_label1.Text = "幼稚園"
+        '
+        'maininc_chi_edu_school_val_label1
+        '
+        Me.maininc_chi_edu_school_val_label1.AutoSize = True
+        Me.maininc_chi_edu_school_val_label1.Location = New System.Drawing.Point(5, 24)
+        Me.maininc_chi_edu_school_val_label1.Name = "maininc_chi_edu_school_val_label1"
+        Me.maininc_chi_edu_school_val_label1.Size = New System.Drawing.Size(60, 12)
+        Me.maininc_chi_edu_school_val_label1.TabIndex = 8
+        Me.maininc_chi_edu_school_val_label1.Text = "教育費"
+        '
+        'maininc_chi_edu_kind_school_val1
+        '
+        Me.maininc_chi_edu_kind_school_val1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_1BindingSource, "kind_school_val", True))
+        Me.maininc_chi_edu_kind_school_val1.Location = New System.Drawing.Point(70, 19)
+        Me.maininc_chi_edu_kind_school_val1.Name = "maininc_chi_edu_kind_school_val1"
+        Me.maininc_chi_edu_kind_school_val1.Size = New System.Drawing.Size(58, 19)
+        Me.maininc_chi_edu_kind_school_val1.TabIndex = 9
+        '
+        'maininc_chi_edu_colleges_val_label1
+        '
+        Me.maininc_chi_edu_colleges_val_label1.AutoSize = True
+        Me.maininc_chi_edu_colleges_val_label1.Location = New System.Drawing.Point(620, 3)
+        Me.maininc_chi_edu_colleges_val_label1.Name = "maininc_chi_edu_colleges_val_label1"
+        Me.maininc_chi_edu_colleges_val_label1.Size = New System.Drawing.Size(100, 12)
+        Me.maininc_chi_edu_colleges_val_label1.TabIndex = 10
+        Me.maininc_chi_edu_colleges_val_label1.Text = "大学等"
+        '
+        'maininc_chi_edu_college_val_det_btn1
+        '
+        Me.maininc_chi_edu_college_val_det_btn1.Location = New System.Drawing.Point(570, 18)
+        Me.maininc_chi_edu_college_val_det_btn1.Name = "maininc_chi_edu_college_val_det_btn1"
+        Me.maininc_chi_edu_college_val_det_btn1.Size = New System.Drawing.Size(40, 21)
+        Me.maininc_chi_edu_college_val_det_btn1.TabIndex = 11
+        Me.maininc_chi_edu_college_val_det_btn1.Text = "詳細"
+        Me.maininc_chi_edu_college_val_det_btn1.UseVisualStyleBackColor = True
+        '
+        'maininc_chi_edu_college_val_label1
+        '
+        Me.maininc_chi_edu_college_val_label1.AutoSize = True
+        Me.maininc_chi_edu_college_val_label1.Location = New System.Drawing.Point(510, 3)
+        Me.maininc_chi_edu_college_val_label1.Name = "maininc_chi_edu_college_val_label1"
+        Me.maininc_chi_edu_college_val_label1.Size = New System.Drawing.Size(100, 12)
+        Me.maininc_chi_edu_college_val_label1.TabIndex = 12
+        Me.maininc_chi_edu_college_val_label1.Text = "大学"
+        '
+        'maininc_chi_edu_ele_school_val1
+        '
+        Me.maininc_chi_edu_ele_school_val1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_1BindingSource, "ele_school_val", True))
+        Me.maininc_chi_edu_ele_school_val1.Location = New System.Drawing.Point(180, 19)
+        Me.maininc_chi_edu_ele_school_val1.Name = "maininc_chi_edu_ele_school_val1"
+        Me.maininc_chi_edu_ele_school_val1.Size = New System.Drawing.Size(58, 19)
+        Me.maininc_chi_edu_ele_school_val1.TabIndex = 13
+        '
+        'maininc_chi_edu_high_school_val1
+        '
+        Me.maininc_chi_edu_high_school_val1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_1BindingSource, "high_school_val", True))
+        Me.maininc_chi_edu_high_school_val1.Location = New System.Drawing.Point(400, 19)
+        Me.maininc_chi_edu_high_school_val1.Name = "maininc_chi_edu_high_school_val1"
+        Me.maininc_chi_edu_high_school_val1.Size = New System.Drawing.Size(58, 19)
+        Me.maininc_chi_edu_high_school_val1.TabIndex = 14
+        '
+        'maininc_chi_edu_mid_school_val1
+        '
+        Me.maininc_chi_edu_mid_school_val1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_1BindingSource, "mid_school_val", True))
+        Me.maininc_chi_edu_mid_school_val1.Location = New System.Drawing.Point(290, 19)
+        Me.maininc_chi_edu_mid_school_val1.Name = "maininc_chi_edu_mid_school_val1"
+        Me.maininc_chi_edu_mid_school_val1.Size = New System.Drawing.Size(58, 19)
+        Me.maininc_chi_edu_mid_school_val1.TabIndex = 15
+        '
+        'maininc_chi_edu_college_school_val1
+        '
+        Me.maininc_chi_edu_college_school_val1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_1BindingSource, "univ_school_val", True))
+        Me.maininc_chi_edu_college_school_val1.Location = New System.Drawing.Point(510, 19)
+        Me.maininc_chi_edu_college_school_val1.Name = "maininc_chi_edu_college_school_val1"
+        Me.maininc_chi_edu_college_school_val1.Size = New System.Drawing.Size(58, 19)
+        Me.maininc_chi_edu_college_school_val1.TabIndex = 16
+        '
+        'maininc_chi_edu_school_test_val_btn1
+        '
+        Me.maininc_chi_edu_school_test_val_btn1.Location = New System.Drawing.Point(620, 17)
+        Me.maininc_chi_edu_school_test_val_btn1.Name = "maininc_chi_edu_school_test_val_btn1"
+        Me.maininc_chi_edu_school_test_val_btn1.Size = New System.Drawing.Size(100, 23)
+        Me.maininc_chi_edu_school_test_val_btn1.TabIndex = 17
+        Me.maininc_chi_edu_school_test_val_btn1.Text = "教育費参考資料"
+        Me.maininc_chi_edu_school_test_val_btn1.UseVisualStyleBackColor = True
+        '
+        'maininc_chi_edu_all_val_panel1
+        '
+        Me.maininc_chi_edu_all_val_panel1.Controls.Add(Me.maininc_chi_edu_all_vals_label1)
+        Me.maininc_chi_edu_all_val_panel1.Controls.Add(Me.maininc_chi_edu_all_val_label1)
+        Me.maininc_chi_edu_all_val_panel1.Controls.Add(Me.maininc_chi_edu_all_upval_label1)
+        Me.maininc_chi_edu_all_val_panel1.Location = New System.Drawing.Point(851, 74)
+        Me.maininc_chi_edu_all_val_panel1.Name = "maininc_chi_edu_all_val_panel1"
+        Me.maininc_chi_edu_all_val_panel1.Size = New System.Drawing.Size(91, 46)
+        Me.maininc_chi_edu_all_val_panel1.TabIndex = 11
+        '
+        'maininc_chi_edu_all_vals_label1
+        '
+        Me.maininc_chi_edu_all_vals_label1.AutoSize = True
+        Me.maininc_chi_edu_all_vals_label1.Location = New System.Drawing.Point(3, 3)
+        Me.maininc_chi_edu_all_vals_label1.Name = "maininc_chi_edu_all_vals_label1"
+        Me.maininc_chi_edu_all_vals_label1.Size = New System.Drawing.Size(60, 12)
+        Me.maininc_chi_edu_all_vals_label1.TabIndex = 0
+        Me.maininc_chi_edu_all_vals_label1.Text = "合計金額"
+        '
+        'maininc_chi_edu_all_val_label1
+        '
+        Me.maininc_chi_edu_all_val_label1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_1BindingSource, "all_val", True))
+        Me.maininc_chi_edu_all_val_label1.Location = New System.Drawing.Point(3, 17)
+        Me.maininc_chi_edu_all_val_label1.Name = "maininc_chi_edu_all_val_label1"
+        Me.maininc_chi_edu_all_val_label1.Size = New System.Drawing.Size(80, 12)
+        Me.maininc_chi_edu_all_val_label1.TabIndex = 1
+        '
+        'maininc_chi_edu_all_upval_label1
+        '
+        Me.maininc_chi_edu_all_upval_label1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_1BindingSource, "upall_val", True))
+        Me.maininc_chi_edu_all_upval_label1.Location = New System.Drawing.Point(3, 30)
+        Me.maininc_chi_edu_all_upval_label1.Name = "maininc_chi_edu_all_upval_label1"
+        Me.maininc_chi_edu_all_upval_label1.Size = New System.Drawing.Size(80, 12)
+        Me.maininc_chi_edu_all_upval_label1.TabIndex = 2
+        '
+        'maininc_chi_edu2
+        '
+        Me.maininc_chi_edu2.Controls.Add(Me.maininc_chi_edu_grade_label2)
+        Me.maininc_chi_edu2.Controls.Add(Me.maininc_chi_edu_year_label2)
+        Me.maininc_chi_edu2.Controls.Add(Me.maininc_chi_edu_year_text2)
+        Me.maininc_chi_edu2.Controls.Add(Me.maininc_chi_edu_status_label2)
+        Me.maininc_chi_edu2.Controls.Add(Me.maininc_chi_edu_status_combo2)
+        Me.maininc_chi_edu2.Controls.Add(Me.maininc_chi_edu_fs_age_label2)
+        Me.maininc_chi_edu2.Controls.Add(Me.maininc_chi_edu_age_label2)
+        Me.maininc_chi_edu2.Controls.Add(Me.maininc_chi_edu_fsno_label2)
+        Me.maininc_chi_edu2.Controls.Add(Me.maininc_chi_edu_fsno_text2)
+        Me.maininc_chi_edu2.Controls.Add(Me.maininc_chi_edu_school_val_panel2)
+        Me.maininc_chi_edu2.Controls.Add(Me.maininc_chi_edu_school_type_panel2)
+        Me.maininc_chi_edu2.Controls.Add(Me.maininc_chi_edu_all_val_panel2)
+        Me.maininc_chi_edu2.Dock = System.Windows.Forms.DockStyle.Top
+        Me.maininc_chi_edu2.Location = New System.Drawing.Point(6, 166)
+        Me.maininc_chi_edu2.Name = "maininc_chi_edu2"
+        Me.maininc_chi_edu2.Size = New System.Drawing.Size(951, 124)
+        Me.maininc_chi_edu2.TabIndex = 3
+        '
+        'maininc_chi_edu_grade_label2
+        '
+        Me.maininc_chi_edu_grade_label2.AutoSize = True
+        Me.maininc_chi_edu_grade_label2.Location = New System.Drawing.Point(413, 8)
+        Me.maininc_chi_edu_grade_label2.Name = "maininc_chi_edu_grade_label2"
+        Me.maininc_chi_edu_grade_label2.Size = New System.Drawing.Size(30, 12)
+        Me.maininc_chi_edu_grade_label2.TabIndex = 0
+        Me.maininc_chi_edu_grade_label2.Text = "年生"
+        '
+        'maininc_chi_edu_year_label2
+        '
+        Me.maininc_chi_edu_year_label2.AutoSize = True
+        Me.maininc_chi_edu_year_label2.Location = New System.Drawing.Point(351, 8)
+        Me.maininc_chi_edu_year_label2.Name = "maininc_chi_edu_year_label2"
+        Me.maininc_chi_edu_year_label2.Size = New System.Drawing.Size(30, 12)
+        Me.maininc_chi_edu_year_label2.TabIndex = 1
+        Me.maininc_chi_edu_year_label2.Text = "学年"
+        '
+        'maininc_chi_edu_year_text2
+        '
+        Me.maininc_chi_edu_year_text2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_2BindingSource, "sch_status_grade", True))
+        Me.maininc_chi_edu_year_text2.Location = New System.Drawing.Point(387, 8)
+        Me.maininc_chi_edu_year_text2.Name = "maininc_chi_edu_year_text2"
+        Me.maininc_chi_edu_year_text2.Size = New System.Drawing.Size(20, 12)
+        Me.maininc_chi_edu_year_text2.TabIndex = 2
+        '
+        'maininc_chi_edu_status_label2
+        '
+        Me.maininc_chi_edu_status_label2.AutoSize = True
+        Me.maininc_chi_edu_status_label2.Location = New System.Drawing.Point(229, 8)
+        Me.maininc_chi_edu_status_label2.Name = "maininc_chi_edu_status_label2"
+        Me.maininc_chi_edu_status_label2.Size = New System.Drawing.Size(50, 12)
+        Me.maininc_chi_edu_status_label2.TabIndex = 3
+        Me.maininc_chi_edu_status_label2.Text = "就学状況"
+        '
+        'maininc_chi_edu_status_combo2
+        '
+        Me.maininc_chi_edu_status_combo2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_2BindingSource, "sch_status_mno", True))
+        Me.maininc_chi_edu_status_combo2.Location = New System.Drawing.Point(285, 8)
+        Me.maininc_chi_edu_status_combo2.Name = "maininc_chi_edu_status_combo2"
+        Me.maininc_chi_edu_status_combo2.Size = New System.Drawing.Size(60, 12)
+        Me.maininc_chi_edu_status_combo2.TabIndex = 4
+        '
+        'maininc_chi_edu_fs_age_label2
+        '
+        Me.maininc_chi_edu_fs_age_label2.AutoSize = True
+        Me.maininc_chi_edu_fs_age_label2.Location = New System.Drawing.Point(183, 8)
+        Me.maininc_chi_edu_fs_age_label2.Name = "maininc_chi_edu_fs_age_label2"
+        Me.maininc_chi_edu_fs_age_label2.Size = New System.Drawing.Size(40, 12)
+        Me.maininc_chi_edu_fs_age_label2.TabIndex = 5
+        '
+        'maininc_chi_edu_age_label2
+        '
+        Me.maininc_chi_edu_age_label2.AutoSize = True
+        Me.maininc_chi_edu_age_label2.Location = New System.Drawing.Point(147, 8)
+        Me.maininc_chi_edu_age_label2.Name = "maininc_chi_edu_age_label2"
+        Me.maininc_chi_edu_age_label2.Size = New System.Drawing.Size(30, 12)
+        Me.maininc_chi_edu_age_label2.TabIndex = 6
+        Me.maininc_chi_edu_age_label2.Text = "年齢"
+        '
+        'maininc_chi_edu_fsno_label2
+        '
+        Me.maininc_chi_edu_fsno_label2.AutoSize = True
+        Me.maininc_chi_edu_fsno_label2.Location = New System.Drawing.Point(5, 8)
+        Me.maininc_chi_edu_fsno_label2.Name = "maininc_chi_edu_fsno_label2"
+        Me.maininc_chi_edu_fsno_label2.Size = New System.Drawing.Size(40, 12)
+        Me.maininc_chi_edu_fsno_label2.TabIndex = 7
+        Me.maininc_chi_edu_fsno_label2.Text = "お子様"
+        '
+        'maininc_chi_edu_fsno_text2
+        '
+        Me.maininc_chi_edu_fsno_text2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_2BindingSource, "child_edu_fs_no", True))
+        Me.maininc_chi_edu_fsno_text2.Location = New System.Drawing.Point(51, 8)
+        Me.maininc_chi_edu_fsno_text2.Name = "maininc_chi_edu_fsno_text2"
+        Me.maininc_chi_edu_fsno_text2.Size = New System.Drawing.Size(90, 12)
+        Me.maininc_chi_edu_fsno_text2.TabIndex = 8
+        '
+        'maininc_chi_edu_school_val_panel2
+        '
+        Me.maininc_chi_edu_school_val_panel2.Controls.Add(Me.maininc_chi_edu_kind_school_val2)
+        Me.maininc_chi_edu_school_val_panel2.Controls.Add(Me.maininc_chi_edu_colleges_val_label2)
+        Me.maininc_chi_edu_school_val_panel2.Controls.Add(Me.maininc_chi_edu_college_val_det_btn2)
+        Me.maininc_chi_edu_school_val_panel2.Controls.Add(Me.maininc_chi_edu_college_val_label2)
+        Me.maininc_chi_edu_school_val_panel2.Controls.Add(Me.maininc_chi_edu_high_val_det_btn2)
+        Me.maininc_chi_edu_school_val_panel2.Controls.Add(Me.maininc_chi_edu_high_val_label2)
+        Me.maininc_chi_edu_school_val_panel2.Controls.Add(Me.maininc_chi_edu_mid_val_det_btn2)
+        Me.maininc_chi_edu_school_val_panel2.Controls.Add(Me.maininc_chi_edu_mid_val_label2)
+        Me.maininc_chi_edu_school_val_panel2.Controls.Add(Me.maininc_chi_edu_ele_val_det_btn2)
+        Me.maininc_chi_edu_school_val_panel2.Controls.Add(Me.maininc_chi_edu_ele_val_label2)
+        Me.maininc_chi_edu_school_val_panel2.Controls.Add(Me.maininc_chi_edu_kind_val_det_btn2)
+        Me.maininc_chi_edu_school_val_panel2.Controls.Add(Me.maininc_chi_edu_kind_val_label2)
+        Me.maininc_chi_edu_school_val_panel2.Controls.Add(Me.maininc_chi_edu_school_val_label2)
+        Me.maininc_chi_edu_school_val_panel2.Controls.Add(Me.maininc_chi_edu_ele_school_val2)
+        Me.maininc_chi_edu_school_val_panel2.Controls.Add(Me.maininc_chi_edu_mid_school_val2)
+        Me.maininc_chi_edu_school_val_panel2.Controls.Add(Me.maininc_chi_edu_high_school_val2)
+        Me.maininc_chi_edu_school_val_panel2.Controls.Add(Me.maininc_chi_edu_college_school_val2)
+        Me.maininc_chi_edu_school_val_panel2.Controls.Add(Me.maininc_chi_edu_school_test_val_btn2)
+        Me.maininc_chi_edu_school_val_panel2.Location = New System.Drawing.Point(3, 74)
+        Me.maininc_chi_edu_school_val_panel2.Name = "maininc_chi_edu_school_val_panel2"
+        Me.maininc_chi_edu_school_val_panel2.Size = New System.Drawing.Size(845, 46)
+        Me.maininc_chi_edu_school_val_panel2.TabIndex = 9
+        '
+        'maininc_chi_edu_kind_school_val2
+        '
+        Me.maininc_chi_edu_kind_school_val2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_2BindingSource, "kind_school_val", True))
+        Me.maininc_chi_edu_kind_school_val2.Location = New System.Drawing.Point(70, 19)
+        Me.maininc_chi_edu_kind_school_val2.Name = "maininc_chi_edu_kind_school_val2"
+        Me.maininc_chi_edu_kind_school_val2.Size = New System.Drawing.Size(58, 19)
+        Me.maininc_chi_edu_kind_school_val2.TabIndex = 0
+        '
+        'maininc_chi_edu_colleges_val_label2
+        '
+        Me.maininc_chi_edu_colleges_val_label2.AutoSize = True
+        Me.maininc_chi_edu_colleges_val_label2.Location = New System.Drawing.Point(620, 3)
+        Me.maininc_chi_edu_colleges_val_label2.Name = "maininc_chi_edu_colleges_val_label2"
+        Me.maininc_chi_edu_colleges_val_label2.Size = New System.Drawing.Size(100, 12)
+        Me.maininc_chi_edu_colleges_val_label2.TabIndex = 1
+        Me.maininc_chi_edu_colleges_val_label2.Text = "大学等"
+        '
+        'maininc_chi_edu_college_val_det_btn2
+        '
+        Me.maininc_chi_edu_college_val_det_btn2.Location = New System.Drawing.Point(570, 18)
+        Me.maininc_chi_edu_college_val_det_btn2.Name = "maininc_chi_edu_college_val_det_btn2"
+        Me.maininc_chi_edu_college_val_det_btn2.Size = New System.Drawing.Size(40, 21)
+        Me.maininc_chi_edu_college_val_det_btn2.TabIndex = 2
+        Me.maininc_chi_edu_college_val_det_btn2.Text = "詳細"
+        Me.maininc_chi_edu_college_val_det_btn2.UseVisualStyleBackColor = True
+        '
+        'maininc_chi_edu_college_val_label2
+        '
+        Me.maininc_chi_edu_college_val_label2.AutoSize = True
+        Me.maininc_chi_edu_college_val_label2.Location = New System.Drawing.Point(510, 3)
+        Me.maininc_chi_edu_college_val_label2.Name = "maininc_chi_edu_college_val_label2"
+        Me.maininc_chi_edu_college_val_label2.Size = New System.Drawing.Size(100, 12)
+        Me.maininc_chi_edu_college_val_label2.TabIndex = 3
+        Me.maininc_chi_edu_college_val_label2.Text = "大学"
+        '
+        'maininc_chi_edu_high_val_det_btn2
+        '
+        Me.maininc_chi_edu_high_val_det_btn2.Location = New System.Drawing.Point(460, 18)
+        Me.maininc_chi_edu_high_val_det_btn2.Name = "maininc_chi_edu_high_val_det_btn2"
+        Me.maininc_chi_edu_high_val_det_btn2.Size = New System.Drawing.Size(40, 21)
+        Me.maininc_chi_edu_high_val_det_btn2.TabIndex = 4
+        Me.maininc_chi_edu_high_val_det_btn2.Text = "詳細"
+        Me.maininc_chi_edu_high_val_det_btn2.UseVisualStyleBackColor = True
+        '
+        'maininc_chi_edu_high_val_label2
+        '
+        Me.maininc_chi_edu_high_val_label2.AutoSize = True
+        Me.maininc_chi_edu_high_val_label2.Location = New System.Drawing.Point(400, 3)
+        Me.maininc_chi_edu_high_val_label2.Name = "maininc_chi_edu_high_val_label2"
+        Me.maininc_chi_edu_high_val_label2.Size = New System.Drawing.Size(100, 12)
+        Me.maininc_chi_edu_high_val_label2.TabIndex = 5
+        Me.maininc_chi_edu_high_val_label2.Text = "高校"
+        '
+        'maininc_chi_edu_mid_val_det_btn2
+        '
+        Me.maininc_chi_edu_mid_val_det_btn2.Location = New System.Drawing.Point(350, 18)
+        Me.maininc_chi_edu_mid_val_det_btn2.Name = "maininc_chi_edu_mid_val_det_btn2"
+        Me.maininc_chi_edu_mid_val_det_btn2.Size = New System.Drawing.Size(40, 21)
+        Me.maininc_chi_edu_mid_val_det_btn2.TabIndex = 6
+        Me.maininc_chi_edu_mid_val_det_btn2.Text = "詳細"
+        Me.maininc_chi_edu_mid_val_det_btn2.UseVisualStyleBackColor = True
+        '
+        'maininc_chi_edu_mid_val_label2
+        '
+        Me.maininc_chi_edu_mid_val_label2.AutoSize = True
+        Me.maininc_chi_edu_mid_val_label2.Location = New System.Drawing.Point(290, 3)
+        Me.maininc_chi_edu_mid_val_label2.Name = "maininc_chi_edu_mid_val_label2"
+        Me.maininc_chi_edu_mid_val_label2.Size = New System.Drawing.Size(100, 12)
+        Me.maininc_chi_edu_mid_val_label2.TabIndex = 7
+        Me.maininc_chi_edu_mid_val_label2.Text = "中学校"
+        '
+        'maininc_chi_edu_ele_val_det_btn2
+        '
+        Me.maininc_chi_edu_ele_val_det_btn2.Location = New System.Drawing.Point(240, 18)
+        Me.maininc_chi_edu_ele_val_det_btn2.Name = "maininc_chi_edu_ele_val_det_btn2"
+        Me.maininc_chi_edu_ele_val_det_btn2.Size = New System.Drawing.Size(40, 21)
+        Me.maininc_chi_edu_ele_val_det_btn2.TabIndex = 8
+        Me.maininc_chi_edu_ele_val_det_btn2.Text = "詳細"
+        Me.maininc_chi_edu_ele_val_det_btn2.UseVisualStyleBackColor = True
+        '
+        'maininc_chi_edu_ele_val_label2
+        '
+        Me.maininc_chi_edu_ele_val_label2.AutoSize = True
+        Me.maininc_chi_edu_ele_val_label2.Location = New System.Drawing.Point(180, 3)
+        Me.maininc_chi_edu_ele_val_label2.Name = "maininc_chi_edu_ele_val_label2"
+        Me.maininc_chi_edu_ele_val_label2.Size = New System.Drawing.Size(100, 12)
+        Me.maininc_chi_edu_ele_val_label2.TabIndex = 9
+        Me.maininc_chi_edu_ele_val_label2.Text = "小学校"
+        '
+        'maininc_chi_edu_kind_val_det_btn2
+        '
+        Me.maininc_chi_edu_kind_val_det_btn2.Location = New System.Drawing.Point(130, 18)
+        Me.maininc_chi_edu_kind_val_det_btn2.Name = "maininc_chi_edu_kind_val_det_btn2"
+        Me.maininc_chi_edu_kind_val_det_btn2.Size = New System.Drawing.Size(40, 21)
+        Me.maininc_chi_edu_kind_val_det_btn2.TabIndex = 10
+        Me.maininc_chi_edu_kind_val_det_btn2.Text = "詳細"
+        Me.maininc_chi_edu_kind_val_det_btn2.UseVisualStyleBackColor = True
+        '
+        'maininc_chi_edu_kind_val_label2
+        '
+        Me.maininc_chi_edu_kind_val_label2.AutoSize = True
+        Me.maininc_chi_edu_kind_val_label2.Location = New System.Drawing.Point(70, 3)
+        Me.maininc_chi_edu_kind_val_label2.Name = "maininc_chi_edu_kind_val_label2"
+        Me.maininc_chi_edu_kind_val_label2.Size = New System.Drawing.Size(100, 12)
+        Me.maininc_chi_edu_kind_val_label2.TabIndex = 11
+        Me.maininc_chi_edu_kind_val_label2.Text = "幼稚園"
+        '
+        'maininc_chi_edu_school_val_label2
+        '
+        Me.maininc_chi_edu_school_val_label2.AutoSize = True
+        Me.maininc_chi_edu_school_val_label2.Location = New System.Drawing.Point(5, 24)
+        Me.maininc_chi_edu_school_val_label2.Name = "maininc_chi_edu_school_val_label2"
+        Me.maininc_chi_edu_school_val_label2.Size = New System.Drawing.Size(60, 12)
+        Me.maininc_chi_edu_school_val_label2.TabIndex = 12
+        Me.maininc_chi_edu_school_val_label2.Text = "教育費"
+        '
+        'maininc_chi_edu_ele_school_val2
+        '
+        Me.maininc_chi_edu_ele_school_val2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_2BindingSource, "ele_school_val", True))
+        Me.maininc_chi_edu_ele_school_val2.Location = New System.Drawing.Point(180, 19)
+        Me.maininc_chi_edu_ele_school_val2.Name = "maininc_chi_edu_ele_school_val2"
+        Me.maininc_chi_edu_ele_school_val2.Size = New System.Drawing.Size(58, 19)
+        Me.maininc_chi_edu_ele_school_val2.TabIndex = 13
+        '
+        'maininc_chi_edu_mid_school_val2
+        '
+        Me.maininc_chi_edu_mid_school_val2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_2BindingSource, "mid_school_val", True))
+        Me.maininc_chi_edu_mid_school_val2.Location = New System.Drawing.Point(290, 19)
+        Me.maininc_chi_edu_mid_school_val2.Name = "maininc_chi_edu_mid_school_val2"
+        Me.maininc_chi_edu_mid_school_val2.Size = New System.Drawing.Size(58, 19)
+        Me.maininc_chi_edu_mid_school_val2.TabIndex = 14
+        '
+        'maininc_chi_edu_high_school_val2
+        '
+        Me.maininc_chi_edu_high_school_val2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_2BindingSource, "high_school_val", True))
+        Me.maininc_chi_edu_high_school_val2.Location = New System.Drawing.Point(400, 19)
+        Me.maininc_chi_edu_high_school_val2.Name = "maininc_chi_edu_high_school_val2"
+        Me.maininc_chi_edu_high_school_val2.Size = New System.Drawing.Size(58, 19)
+        Me.maininc_chi_edu_high_school_val2.TabIndex = 15
+        '
+        'maininc_chi_edu_college_school_val2
+        '
+        Me.maininc_chi_edu_college_school_val2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_2BindingSource, "univ_school_val", True))
+        Me.maininc_chi_edu_college_school_val2.Location = New System.Drawing.Point(510, 19)
+        Me.maininc_chi_edu_college_school_val2.Name = "maininc_chi_edu_college_school_val2"
+        Me.maininc_chi_edu_college_school_val2.Size = New System.Drawing.Size(58, 19)
+        Me.maininc_chi_edu_college_school_val2.TabIndex = 16
+        '
+        'maininc_chi_edu_school_test_val_btn2
+        '
+        Me.maininc_chi_edu_school_test_val_btn2.Location = New System.Drawing.Point(620, 17)
+        Me.maininc_chi_edu_school_test_val_btn2.Name = "maininc_chi_edu_school_test_val_btn2"
+        Me.maininc_chi_edu_school_test_val_btn2.Size = New System.Drawing.Size(100, 23)
+        Me.maininc_chi_edu_school_test_val_btn2.TabIndex = 17
+        Me.maininc_chi_edu_school_test_val_btn2.Text = "教育費参考資料"
+        Me.maininc_chi_edu_school_test_val_btn2.UseVisualStyleBackColor = True
+        '
+        'maininc_chi_edu_school_type_panel2
+        '
+        Me.maininc_chi_edu_school_type_panel2.Controls.Add(Me.maininc_chi_edu_area_mno2)
+        Me.maininc_chi_edu_school_type_panel2.Controls.Add(Me.maininc_chi_edu_area_label2)
+        Me.maininc_chi_edu_school_type_panel2.Controls.Add(Me.maininc_chi_edu_study_mno2)
+        Me.maininc_chi_edu_school_type_panel2.Controls.Add(Me.maininc_chi_edu_colleges_label2)
+        Me.maininc_chi_edu_school_type_panel2.Controls.Add(Me.maininc_chi_edu_college_mno2)
+        Me.maininc_chi_edu_school_type_panel2.Controls.Add(Me.maininc_chi_edu_high_school_mno2)
+        Me.maininc_chi_edu_school_type_panel2.Controls.Add(Me.maininc_chi_edu_mid_school_mno2)
+        Me.maininc_chi_edu_school_type_panel2.Controls.Add(Me.maininc_chi_edu_ele_school_mno2)
+        Me.maininc_chi_edu_school_type_panel2.Controls.Add(Me.maininc_chi_edu_kind_school_mno2)
+        Me.maininc_chi_edu_school_type_panel2.Controls.Add(Me.maininc_chi_edu_school_type_label2)
+        Me.maininc_chi_edu_school_type_panel2.Controls.Add(Me.maininc_chi_edu_college_label2)
+        Me.maininc_chi_edu_school_type_panel2.Controls.Add(Me.maininc_chi_edu_high_school_label2)
+        Me.maininc_chi_edu_school_type_panel2.Controls.Add(Me.maininc_chi_edu_mid_school_label2)
+        Me.maininc_chi_edu_school_type_panel2.Controls.Add(Me.maininc_chi_edu_ele_school_label2)
+        Me.maininc_chi_edu_school_type_panel2.Controls.Add(Me.maininc_chi_edu_kind_school_label2)
+        Me.maininc_chi_edu_school_type_panel2.Location = New System.Drawing.Point(3, 26)
+        Me.maininc_chi_edu_school_type_panel2.Name = "maininc_chi_edu_school_type_panel2"
+        Me.maininc_chi_edu_school_type_panel2.Size = New System.Drawing.Size(941, 46)
+        Me.maininc_chi_edu_school_type_panel2.TabIndex = 10
+        '
+        'maininc_chi_edu_area_mno2
+        '
+        Me.maininc_chi_edu_area_mno2.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_2BindingSource, "area_mno", True))
+        Me.maininc_chi_edu_area_mno2.DataSource = Me.Areamst13BindingSource
+        Me.maininc_chi_edu_area_mno2.DisplayMember = "area_name"
+        Me.maininc_chi_edu_area_mno2.FormattingEnabled = True
+        Me.maininc_chi_edu_area_mno2.Location = New System.Drawing.Point(730, 19)
+        Me.maininc_chi_edu_area_mno2.Name = "maininc_chi_edu_area_mno2"
+        Me.maininc_chi_edu_area_mno2.Size = New System.Drawing.Size(100, 20)
+        Me.maininc_chi_edu_area_mno2.TabIndex = 0
+        Me.maininc_chi_edu_area_mno2.ValueMember = "area_name"
+        '
+        'maininc_chi_edu_area_label2
+        '
+        Me.maininc_chi_edu_area_label2.AutoSize = True
+        Me.maininc_chi_edu_area_label2.Location = New System.Drawing.Point(730, 3)
+        Me.maininc_chi_edu_area_label2.Name = "maininc_chi_edu_area_label2"
+        Me.maininc_chi_edu_area_label2.Size = New System.Drawing.Size(100, 12)
+        Me.maininc_chi_edu_area_label2.TabIndex = 1
+        Me.maininc_chi_edu_area_label2.Text = "住まい"
+        '
+        'maininc_chi_edu_study_mno2
+        '
+        Me.maininc_chi_edu_study_mno2.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_2BindingSource, "study_mno", True))
+        Me.maininc_chi_edu_study_mno2.DataSource = Me.Studymst13BindingSource
+        Me.maininc_chi_edu_study_mno2.DisplayMember = "study_name"
+        Me.maininc_chi_edu_study_mno2.FormattingEnabled = True
+        Me.maininc_chi_edu_study_mno2.Location = New System.Drawing.Point(620, 19)
+        Me.maininc_chi_edu_study_mno2.Name = "maininc_chi_edu_study_mno2"
+        Me.maininc_chi_edu_study_mno2.Size = New System.Drawing.Size(100, 20)
+        Me.maininc_chi_edu_study_mno2.TabIndex = 2
+        Me.maininc_chi_edu_study_mno2.ValueMember = "study_name"
+        '
+        'maininc_chi_edu_colleges_label2
+        '
+        Me.maininc_chi_edu_colleges_label2.AutoSize = True
+        Me.maininc_chi_edu_colleges_label2.Location = New System.Drawing.Point(620, 3)
+        Me.maininc_chi_edu_colleges_label2.Name = "maininc_chi_edu_colleges_label2"
+        Me.maininc_chi_edu_colleges_label2.Size = New System.Drawing.Size(100, 12)
+        Me.maininc_chi_edu_colleges_label2.TabIndex = 3
+        Me.maininc_chi_edu_colleges_label2.Text = "学部"
+        '
+        'maininc_chi_edu_college_mno2
+        '
+        Me.maininc_chi_edu_college_mno2.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_2BindingSource, "collenge_mno", True))
+        Me.maininc_chi_edu_college_mno2.DataSource = Me.Collengemst13BindingSource
+        Me.maininc_chi_edu_college_mno2.DisplayMember = "collenge_name"
+        Me.maininc_chi_edu_college_mno2.FormattingEnabled = True
+        Me.maininc_chi_edu_college_mno2.Location = New System.Drawing.Point(510, 19)
+        Me.maininc_chi_edu_college_mno2.Name = "maininc_chi_edu_college_mno2"
+        Me.maininc_chi_edu_college_mno2.Size = New System.Drawing.Size(100, 20)
+        Me.maininc_chi_edu_college_mno2.TabIndex = 4
+        Me.maininc_chi_edu_college_mno2.ValueMember = "collenge_name"
+        '
+        'maininc_chi_edu_high_school_mno2
+        '
+        Me.maininc_chi_edu_high_school_mno2.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_2BindingSource, "high_school_mno", True))
+        Me.maininc_chi_edu_high_school_mno2.DataSource = Me.Schoolmstmi1BindingSource
+        Me.maininc_chi_edu_high_school_mno2.DisplayMember = "school_name"
+        Me.maininc_chi_edu_high_school_mno2.FormattingEnabled = True
+        Me.maininc_chi_edu_high_school_mno2.Location = New System.Drawing.Point(400, 19)
+        Me.maininc_chi_edu_high_school_mno2.Name = "maininc_chi_edu_high_school_mno2"
+        Me.maininc_chi_edu_high_school_mno2.Size = New System.Drawing.Size(100, 20)
+        Me.maininc_chi_edu_high_school_mno2.TabIndex = 5
+        Me.maininc_chi_edu_high_school_mno2.ValueMember = "school_name"
+        '
+        'maininc_chi_edu_mid_school_mno2
+        '
+        Me.maininc_chi_edu_mid_school_mno2.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_2BindingSource, "mid_school_mno", True))
+        Me.maininc_chi_edu_mid_school_mno2.DataSource = Me.Schoolmstmi11BindingSource
+        Me.maininc_chi_edu_mid_school_mno2.DisplayMember = "school_name"
+        Me.maininc_chi_edu_mid_school_mno2.FormattingEnabled = True
+        Me.maininc_chi_edu_mid_school_mno2.Location = New System.Drawing.Point(290, 19)
+        Me.maininc_chi_edu_mid_school_mno2.Name = "maininc_chi_edu_mid_school_mno2"
+        Me.maininc_chi_edu_mid_school_mno2.Size = New System.Drawing.Size(100, 20)
+        Me.maininc_chi_edu_mid_school_mno2.TabIndex = 6
+        Me.maininc_chi_edu_mid_school_mno2.ValueMember = "school_name"
+        '
+        'maininc_chi_edu_ele_school_mno2
+        '
+        Me.maininc_chi_edu_ele_school_mno2.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_2BindingSource, "ele_school_mno", True))
+        Me.maininc_chi_edu_ele_school_mno2.DataSource = Me.Schoolmstmi12BindingSource
+        Me.maininc_chi_edu_ele_school_mno2.DisplayMember = "school_name"
+        Me.maininc_chi_edu_ele_school_mno2.FormattingEnabled = True
+        Me.maininc_chi_edu_ele_school_mno2.Location = New System.Drawing.Point(180, 19)
+        Me.maininc_chi_edu_ele_school_mno2.Name = "maininc_chi_edu_ele_school_mno2"
+        Me.maininc_chi_edu_ele_school_mno2.Size = New System.Drawing.Size(100, 20)
+        Me.maininc_chi_edu_ele_school_mno2.TabIndex = 7
+        Me.maininc_chi_edu_ele_school_mno2.ValueMember = "school_name"
+        '
+        'maininc_chi_edu_kind_school_mno2
+        '
+        Me.maininc_chi_edu_kind_school_mno2.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_2BindingSource, "kind_school_mno", True))
+        Me.maininc_chi_edu_kind_school_mno2.DataSource = Me.Schoolmstmi13BindingSource
+        Me.maininc_chi_edu_kind_school_mno2.DisplayMember = "school_name"
+        Me.maininc_chi_edu_kind_school_mno2.FormattingEnabled = True
+        Me.maininc_chi_edu_kind_school_mno2.Location = New System.Drawing.Point(70, 19)
+        Me.maininc_chi_edu_kind_school_mno2.Name = "maininc_chi_edu_kind_school_mno2"
+        Me.maininc_chi_edu_kind_school_mno2.Size = New System.Drawing.Size(100, 20)
+        Me.maininc_chi_edu_kind_school_mno2.TabIndex = 8
+        Me.maininc_chi_edu_kind_school_mno2.ValueMember = "school_name"
+        '
+        'maininc_chi_edu_school_type_label2
+        '
+        Me.maininc_chi_edu_school_type_label2.AutoSize = True
+        Me.maininc_chi_edu_school_type_label2.Location = New System.Drawing.Point(5, 24)
+        Me.maininc_chi_edu_school_type_label2.Name = "maininc_chi_edu_school_type_label2"
+        Me.maininc_chi_edu_school_type_label2.Size = New System.Drawing.Size(60, 12)
+        Me.maininc_chi_edu_school_type_label2.TabIndex = 9
+        Me.maininc_chi_edu_school_type_label2.Text = "学校種別"
+        '
+        'maininc_chi_edu_college_label2
+        '
+        Me.maininc_chi_edu_college_label2.AutoSize = True
+        Me.maininc_chi_edu_college_label2.Location = New System.Drawing.Point(510, 3)
+        Me.maininc_chi_edu_college_label2.Name = "maininc_chi_edu_college_label2"
+        Me.maininc_chi_edu_college_label2.Size = New System.Drawing.Size(100, 12)
+        Me.maininc_chi_edu_college_label2.TabIndex = 10
+        Me.maininc_chi_edu_college_label2.Text = "大学"
+        '
+        'maininc_chi_edu_high_school_label2
+        '
+        Me.maininc_chi_edu_high_school_label2.AutoSize = True
+        Me.maininc_chi_edu_high_school_label2.Location = New System.Drawing.Point(400, 3)
+        Me.maininc_chi_edu_high_school_label2.Name = "maininc_chi_edu_high_school_label2"
+        Me.maininc_chi_edu_high_school_label2.Size = New System.Drawing.Size(100, 12)
+        Me.maininc_chi_edu_high_school_label2.TabIndex = 11
+        Me.maininc_chi_edu_high_school_label2.Text = "高校"
+        '
+        'maininc_chi_edu_mid_school_label2
+        '
+        Me.maininc_chi_edu_mid_school_label2.AutoSize = True
+        Me.maininc_chi_edu_mid_school_label2.Location = New System.Drawing.Point(290, 3)
+        Me.maininc_chi_edu_mid_school_label2.Name = "maininc_chi_edu_mid_school_label2"
+        Me.maininc_chi_edu_mid_school_label2.Size = New System.Drawing.Size(100, 12)
+        Me.maininc_chi_edu_mid_school_label2.TabIndex = 12
+        Me.maininc_chi_edu_mid_school_label2.Text = "中学校"
+        '
+        'maininc_chi_edu_ele_school_label2
+        '
+        Me.maininc_chi_edu_ele_school_label2.AutoSize = True
+        Me.maininc_chi_edu_ele_school_label2.Location = New System.Drawing.Point(180, 3)
+        Me.maininc_chi_edu_ele_school_label2.Name = "maininc_chi_edu_ele_school_label2"
+        Me.maininc_chi_edu_ele_school_label2.Size = New System.Drawing.Size(100, 12)
+        Me.maininc_chi_edu_ele_school_label2.TabIndex = 13
+        Me.maininc_chi_edu_ele_school_label2.Text = "小学校"
+        '
+        'maininc_chi_edu_kind_school_label2
+        '
+        Me.maininc_chi_edu_kind_school_label2.AutoSize = True
+        Me.maininc_chi_edu_kind_school_label2.Location = New System.Drawing.Point(70, 3)
+        Me.maininc_chi_edu_kind_school_label2.Name = "maininc_chi_edu_kind_school_label2"
+        Me.maininc_chi_edu_kind_school_label2.Size = New System.Drawing.Size(100, 12)
+        Me.maininc_chi_edu_kind_school_label2.TabIndex = 14
+        Me.maininc_chi_edu_kind_school_label2.Text = "幼稚園"
+        '
+        'maininc_chi_edu_all_val_panel2
+        '
+        Me.maininc_chi_edu_all_val_panel2.Controls.Add(Me.maininc_chi_edu_all_vals_label2)
+        Me.maininc_chi_edu_all_val_panel2.Controls.Add(Me.maininc_chi_edu_all_val_label2)
+        Me.maininc_chi_edu_all_val_panel2.Controls.Add(Me.maininc_chi_edu_all_upval_label2)
+        Me.maininc_chi_edu_all_val_panel2.Location = New System.Drawing.Point(851, 74)
+        Me.maininc_chi_edu_all_val_panel2.Name = "maininc_chi_edu_all_val_panel2"
+        Me.maininc_chi_edu_all_val_panel2.Size = New System.Drawing.Size(91, 46)
+        Me.maininc_chi_edu_all_val_panel2.TabIndex = 11
+        '
+        'maininc_chi_edu_all_vals_label2
+        '
+        Me.maininc_chi_edu_all_vals_label2.AutoSize = True
+        Me.maininc_chi_edu_all_vals_label2.Location = New System.Drawing.Point(3, 3)
+        Me.maininc_chi_edu_all_vals_label2.Name = "maininc_chi_edu_all_vals_label2"
+        Me.maininc_chi_edu_all_vals_label2.Size = New System.Drawing.Size(60, 12)
+        Me.maininc_chi_edu_all_vals_label2.TabIndex = 0
+        Me.maininc_chi_edu_all_vals_label2.Text = "合計金額"
+        '
+        'maininc_chi_edu_all_val_label2
+        '
+        Me.maininc_chi_edu_all_val_label2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_2BindingSource, "all_val", True))
+        Me.maininc_chi_edu_all_val_label2.Location = New System.Drawing.Point(3, 17)
+        Me.maininc_chi_edu_all_val_label2.Name = "maininc_chi_edu_all_val_label2"
+        Me.maininc_chi_edu_all_val_label2.Size = New System.Drawing.Size(80, 12)
+        Me.maininc_chi_edu_all_val_label2.TabIndex = 1
+        '
+        'maininc_chi_edu_all_upval_label2
+        '
+        Me.maininc_chi_edu_all_upval_label2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_2BindingSource, "upall_val", True))
+        Me.maininc_chi_edu_all_upval_label2.Location = New System.Drawing.Point(3, 30)
+        Me.maininc_chi_edu_all_upval_label2.Name = "maininc_chi_edu_all_upval_label2"
+        Me.maininc_chi_edu_all_upval_label2.Size = New System.Drawing.Size(80, 12)
+        Me.maininc_chi_edu_all_upval_label2.TabIndex = 2
+        '
+        'maininc_chi_edu3
+        '
+        Me.maininc_chi_edu3.Controls.Add(Me.maininc_chi_edu_grade_label3)
+        Me.maininc_chi_edu3.Controls.Add(Me.maininc_chi_edu_year_label3)
+        Me.maininc_chi_edu3.Controls.Add(Me.maininc_chi_edu_year_text3)
+        Me.maininc_chi_edu3.Controls.Add(Me.maininc_chi_edu_status_label3)
+        Me.maininc_chi_edu3.Controls.Add(Me.maininc_chi_edu_status_combo3)
+        Me.maininc_chi_edu3.Controls.Add(Me.maininc_chi_edu_fs_age_label3)
+        Me.maininc_chi_edu3.Controls.Add(Me.maininc_chi_edu_age_label3)
+        Me.maininc_chi_edu3.Controls.Add(Me.maininc_chi_edu_fsno_label3)
+        Me.maininc_chi_edu3.Controls.Add(Me.maininc_chi_edu_fsno_text3)
+        Me.maininc_chi_edu3.Controls.Add(Me.maininc_chi_edu_school_val_panel3)
+        Me.maininc_chi_edu3.Controls.Add(Me.maininc_chi_edu_school_type_panel3)
+        Me.maininc_chi_edu3.Controls.Add(Me.maininc_chi_edu_all_val_panel3)
+        Me.maininc_chi_edu3.Dock = System.Windows.Forms.DockStyle.Top
+        Me.maininc_chi_edu3.Location = New System.Drawing.Point(6, 294)
+        Me.maininc_chi_edu3.Name = "maininc_chi_edu3"
+        Me.maininc_chi_edu3.Size = New System.Drawing.Size(951, 124)
+        Me.maininc_chi_edu3.TabIndex = 4
+        '
+        'maininc_chi_edu_grade_label3
+        '
+        Me.maininc_chi_edu_grade_label3.AutoSize = True
+        Me.maininc_chi_edu_grade_label3.Location = New System.Drawing.Point(413, 8)
+        Me.maininc_chi_edu_grade_label3.Name = "maininc_chi_edu_grade_label3"
+        Me.maininc_chi_edu_grade_label3.Size = New System.Drawing.Size(30, 12)
+        Me.maininc_chi_edu_grade_label3.TabIndex = 0
+        Me.maininc_chi_edu_grade_label3.Text = "年生"
+        '
+        'maininc_chi_edu_year_label3
+        '
+        Me.maininc_chi_edu_year_label3.AutoSize = True
+        Me.maininc_chi_edu_year_label3.Location = New System.Drawing.Point(351, 8)
+        Me.maininc_chi_edu_year_label3.Name = "maininc_chi_edu_year_label3"
+        Me.maininc_chi_edu_year_label3.Size = New System.Drawing.Size(30, 12)
+        Me.maininc_chi_edu_year_label3.TabIndex = 1
+        Me.maininc_chi_edu_year_label3.Text = "学年"
+        '
+        'maininc_chi_edu_year_text3
+        '
+        Me.maininc_chi_edu_year_text3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_3BindingSource, "sch_status_grade", True))
+        Me.maininc_chi_edu_year_text3.Location = New System.Drawing.Point(387, 8)
+        Me.maininc_chi_edu_year_text3.Name = "maininc_chi_edu_year_text3"
+        Me.maininc_chi_edu_year_text3.Size = New System.Drawing.Size(20, 12)
+        Me.maininc_chi_edu_year_text3.TabIndex = 2
+        '
+        'maininc_chi_edu_status_label3
+        '
+        Me.maininc_chi_edu_status_label3.AutoSize = True
+        Me.maininc_chi_edu_status_label3.Location = New System.Drawing.Point(229, 8)
+        Me.maininc_chi_edu_status_label3.Name = "maininc_chi_edu_status_label3"
+        Me.maininc_chi_edu_status_label3.Size = New System.Drawing.Size(50, 12)
+        Me.maininc_chi_edu_status_label3.TabIndex = 3
+        Me.maininc_chi_edu_status_label3.Text = "就学状況"
+        '
+        'maininc_chi_edu_status_combo3
+        '
+        Me.maininc_chi_edu_status_combo3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_3BindingSource, "sch_status_mno", True))
+        Me.maininc_chi_edu_status_combo3.Location = New System.Drawing.Point(285, 8)
+        Me.maininc_chi_edu_status_combo3.Name = "maininc_chi_edu_status_combo3"
+        Me.maininc_chi_edu_status_combo3.Size = New System.Drawing.Size(60, 12)
+        Me.maininc_chi_edu_status_combo3.TabIndex = 4
+        '
+        'maininc_chi_edu_fs_age_label3
+        '
+        Me.maininc_chi_edu_fs_age_label3.AutoSize = True
+        Me.maininc_chi_edu_fs_age_label3.Location = New System.Drawing.Point(183, 8)
+        Me.maininc_chi_edu_fs_age_label3.Name = "maininc_chi_edu_fs_age_label3"
+        Me.maininc_chi_edu_fs_age_label3.Size = New System.Drawing.Size(40, 12)
+        Me.maininc_chi_edu_fs_age_label3.TabIndex = 5
+        '
+        'maininc_chi_edu_age_label3
+        '
+        Me.maininc_chi_edu_age_label3.AutoSize = True
+        Me.maininc_chi_edu_age_label3.Location = New System.Drawing.Point(147, 8)
+        Me.maininc_chi_edu_age_label3.Name = "maininc_chi_edu_age_label3"
+        Me.maininc_chi_edu_age_label3.Size = New System.Drawing.Size(30, 12)
+        Me.maininc_chi_edu_age_label3.TabIndex = 6
+        Me.maininc_chi_edu_age_label3.Text = "年齢"
+        '
+        'maininc_chi_edu_fsno_label3
+        '
+        Me.maininc_chi_edu_fsno_label3.AutoSize = True
+        Me.maininc_chi_edu_fsno_label3.Location = New System.Drawing.Point(5, 8)
+        Me.maininc_chi_edu_fsno_label3.Name = "maininc_chi_edu_fsno_label3"
+        Me.maininc_chi_edu_fsno_label3.Size = New System.Drawing.Size(40, 12)
+        Me.maininc_chi_edu_fsno_label3.TabIndex = 7
+        Me.maininc_chi_edu_fsno_label3.Text = "お子様"
+        '
+        'maininc_chi_edu_fsno_text3
+        '
+        Me.maininc_chi_edu_fsno_text3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_3BindingSource, "child_edu_fs_no", True))
+        Me.maininc_chi_edu_fsno_text3.Location = New System.Drawing.Point(51, 8)
+        Me.maininc_chi_edu_fsno_text3.Name = "maininc_chi_edu_fsno_text3"
+        Me.maininc_chi_edu_fsno_text3.Size = New System.Drawing.Size(90, 12)
+        Me.maininc_chi_edu_fsno_text3.TabIndex = 8
+        '
+        'maininc_chi_edu_school_val_panel3
+        '
+        Me.maininc_chi_edu_school_val_panel3.Controls.Add(Me.maininc_chi_edu_college_school_val3)
+        Me.maininc_chi_edu_school_val_panel3.Controls.Add(Me.maininc_chi_edu_kind_school_val3)
+        Me.maininc_chi_edu_school_val_panel3.Controls.Add(Me.maininc_chi_edu_colleges_val_label3)
+        Me.maininc_chi_edu_school_val_panel3.Controls.Add(Me.maininc_chi_edu_college_val_det_btn3)
+        Me.maininc_chi_edu_school_val_panel3.Controls.Add(Me.maininc_chi_edu_college_val_label3)
+        Me.maininc_chi_edu_school_val_panel3.Controls.Add(Me.maininc_chi_edu_high_val_det_btn3)
+        Me.maininc_chi_edu_school_val_panel3.Controls.Add(Me.maininc_chi_edu_high_val_label3)
+        Me.maininc_chi_edu_school_val_panel3.Controls.Add(Me.maininc_chi_edu_mid_val_det_btn3)
+        Me.maininc_chi_edu_school_val_panel3.Controls.Add(Me.maininc_chi_edu_mid_val_label3)
+        Me.maininc_chi_edu_school_val_panel3.Controls.Add(Me.maininc_chi_edu_ele_val_det_btn3)
+        Me.maininc_chi_edu_school_val_panel3.Controls.Add(Me.maininc_chi_edu_ele_val_label3)
+        Me.maininc_chi_edu_school_val_panel3.Controls.Add(Me.maininc_chi_edu_kind_val_det_btn3)
+        Me.maininc_chi_edu_school_val_panel3.Controls.Add(Me.maininc_chi_edu_kind_val_label3)
+        Me.maininc_chi_edu_school_val_panel3.Controls.Add(Me.maininc_chi_edu_school_val_label3)
+        Me.maininc_chi_edu_school_val_panel3.Controls.Add(Me.maininc_chi_edu_ele_school_val3)
+        Me.maininc_chi_edu_school_val_panel3.Controls.Add(Me.maininc_chi_edu_mid_school_val3)
+        Me.maininc_chi_edu_school_val_panel3.Controls.Add(Me.maininc_chi_edu_high_school_val3)
+        Me.maininc_chi_edu_school_val_panel3.Controls.Add(Me.maininc_chi_edu_school_test_val_btn3)
+        Me.maininc_chi_edu_school_val_panel3.Location = New System.Drawing.Point(3, 74)
+        Me.maininc_chi_edu_school_val_panel3.Name = "maininc_chi_edu_school_val_panel3"
+        Me.maininc_chi_edu_school_val_panel3.Size = New System.Drawing.Size(845, 46)
+        Me.maininc_chi_edu_school_val_panel3.TabIndex = 9
+        '
+        'maininc_chi_edu_college_school_val3
+        '
+        Me.maininc_chi_edu_college_school_val3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_3BindingSource, "univ_school_val", True))
+        Me.maininc_chi_edu_college_school_val3.Location = New System.Drawing.Point(510, 19)
+        Me.maininc_chi_edu_college_school_val3.Name = "maininc_chi_edu_college_school_val3"
+        Me.maininc_chi_edu_college_school_val3.Size = New System.Drawing.Size(58, 19)
+        Me.maininc_chi_edu_college_school_val3.TabIndex = 0
+        '
+        'maininc_chi_edu_kind_school_val3
+        '
+        Me.maininc_chi_edu_kind_school_val3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_3BindingSource, "kind_school_val", True))
+        Me.maininc_chi_edu_kind_school_val3.Location = New System.Drawing.Point(70, 19)
+        Me.maininc_chi_edu_kind_school_val3.Name = "maininc_chi_edu_kind_school_val3"
+        Me.maininc_chi_edu_kind_school_val3.Size = New System.Drawing.Size(58, 19)
+        Me.maininc_chi_edu_kind_school_val3.TabIndex = 1
+        '
+        'maininc_chi_edu_colleges_val_label3
+        '
+        Me.maininc_chi_edu_colleges_val_label3.AutoSize = True
+        Me.maininc_chi_edu_colleges_val_label3.Location = New System.Drawing.Point(620, 3)
+        Me.maininc_chi_edu_colleges_val_label3.Name = "maininc_chi_edu_colleges_val_label3"
+        Me.maininc_chi_edu_colleges_val_label3.Size = New System.Drawing.Size(100, 12)
+        Me.maininc_chi_edu_colleges_val_label3.TabIndex = 2
+        Me.maininc_chi_edu_colleges_val_label3.Text = "大学等"
+        '
+        'maininc_chi_edu_college_val_det_btn3
+        '
+        Me.maininc_chi_edu_college_val_det_btn3.Location = New System.Drawing.Point(570, 18)
+        Me.maininc_chi_edu_college_val_det_btn3.Name = "maininc_chi_edu_college_val_det_btn3"
+        Me.maininc_chi_edu_college_val_det_btn3.Size = New System.Drawing.Size(40, 21)
+        Me.maininc_chi_edu_college_val_det_btn3.TabIndex = 3
+        Me.maininc_chi_edu_college_val_det_btn3.Text = "詳細"
+        Me.maininc_chi_edu_college_val_det_btn3.UseVisualStyleBackColor = True
+        '
+        'maininc_chi_edu_college_val_label3
+        '
+        Me.maininc_chi_edu_college_val_label3.AutoSize = True
+        Me.maininc_chi_edu_college_val_label3.Location = New System.Drawing.Point(510, 3)
+        Me.maininc_chi_edu_college_val_label3.Name = "maininc_chi_edu_college_val_label3"
+        Me.maininc_chi_edu_college_val_label3.Size = New System.Drawing.Size(100, 12)
+        Me.maininc_chi_edu_college_val_label3.TabIndex = 4
+        Me.maininc_chi_edu_college_val_label3.Text = "大学"
+        '
+        'maininc_chi_edu_high_val_det_btn3
+        '
+        Me.maininc_chi_edu_high_val_det_btn3.Location = New System.Drawing.Point(460, 18)
+        Me.maininc_chi_edu_high_val_det_btn3.Name = "maininc_chi_edu_high_val_det_btn3"
+        Me.maininc_chi_edu_high_val_det_btn3.Size = New System.Drawing.Size(40, 21)
+        Me.maininc_chi_edu_high_val_det_btn3.TabIndex = 5
+        Me.maininc_chi_edu_high_val_det_btn3.Text = "詳細"
+        Me.maininc_chi_edu_high_val_det_btn3.UseVisualStyleBackColor = True
+        '
+        'maininc_chi_edu_high_val_label3
+        '
+        Me.maininc_chi_edu_high_val_label3.AutoSize = True
+        Me.maininc_chi_edu_high_val_label3.Location = New System.Drawing.Point(400, 3)
+        Me.maininc_chi_edu_high_val_label3.Name = "maininc_chi_edu_high_val_label3"
+        Me.maininc_chi_edu_high_val_label3.Size = New System.Drawing.Size(100, 12)
+        Me.maininc_chi_edu_high_val_label3.TabIndex = 6
+        Me.maininc_chi_edu_high_val_label3.Text = "高校"
+        '
+        'maininc_chi_edu_mid_val_det_btn3
+        '
+        Me.maininc_chi_edu_mid_val_det_btn3.Location = New System.Drawing.Point(350, 18)
+        Me.maininc_chi_edu_mid_val_det_btn3.Name = "maininc_chi_edu_mid_val_det_btn3"
+        Me.maininc_chi_edu_mid_val_det_btn3.Size = New System.Drawing.Size(40, 21)
+        Me.maininc_chi_edu_mid_val_det_btn3.TabIndex = 7
+        Me.maininc_chi_edu_mid_val_det_btn3.Text = "詳細"
+        Me.maininc_chi_edu_mid_val_det_btn3.UseVisualStyleBackColor = True
+        '
+        'maininc_chi_edu_mid_val_label3
+        '
+        Me.maininc_chi_edu_mid_val_label3.AutoSize = True
+        Me.maininc_chi_edu_mid_val_label3.Location = New System.Drawing.Point(290, 3)
+        Me.maininc_chi_edu_mid_val_label3.Name = "maininc_chi_edu_mid_val_label3"
+        Me.maininc_chi_edu_mid_val_label3.Size = New System.Drawing.Size(100, 12)
+        Me.maininc_chi_edu_mid_val_label3.TabIndex = 8
+        Me.maininc_chi_edu_mid_val_label3.Text = "中学校"
+        '
+        'maininc_chi_edu_ele_val_det_btn3
+        '
+        Me.maininc_chi_edu_ele_val_det_btn3.Location = New System.Drawing.Point(240, 18)
+        Me.maininc_chi_edu_ele_val_det_btn3.Name = "maininc_chi_edu_ele_val_det_btn3"
+        Me.maininc_chi_edu_ele_val_det_btn3.Size = New System.Drawing.Size(40, 21)
+        Me.maininc_chi_edu_ele_val_det_btn3.TabIndex = 9
+        Me.maininc_chi_edu_ele_val_det_btn3.Text = "詳細"
+        Me.maininc_chi_edu_ele_val_det_btn3.UseVisualStyleBackColor = True
+        '
+        'maininc_chi_edu_ele_val_label3
+        '
+        Me.maininc_chi_edu_ele_val_label3.AutoSize = True
+        Me.maininc_chi_edu_ele_val_label3.Location = New System.Drawing.Point(180, 3)
+        Me.maininc_chi_edu_ele_val_label3.Name = "maininc_chi_edu_ele_val_label3"
+        Me.maininc_chi_edu_ele_val_label3.Size = New System.Drawing.Size(100, 12)
+        Me.maininc_chi_edu_ele_val_label3.TabIndex = 10
+        Me.maininc_chi_edu_ele_val_label3.Text = "小学校"
+        '
+        'maininc_chi_edu_kind_val_det_btn3
+        '
+        Me.maininc_chi_edu_kind_val_det_btn3.Location = New System.Drawing.Point(130, 18)
+        Me.maininc_chi_edu_kind_val_det_btn3.Name = "maininc_chi_edu_kind_val_det_btn3"
+        Me.maininc_chi_edu_kind_val_det_btn3.Size = New System.Drawing.Size(40, 21)
+        Me.maininc_chi_edu_kind_val_det_btn3.TabIndex = 11
+        Me.maininc_chi_edu_kind_val_det_btn3.Text = "詳細"
+        Me.maininc_chi_edu_kind_val_det_btn3.UseVisualStyleBackColor = True
+        '
+        'maininc_chi_edu_kind_val_label3
+        '
+        Me.maininc_chi_edu_kind_val_label3.AutoSize = True
+        Me.maininc_chi_edu_kind_val_label3.Location = New System.Drawing.Point(70, 3)
+        Me.maininc_chi_edu_kind_val_label3.Name = "maininc_chi_edu_kind_val_label3"
+        Me.maininc_chi_edu_kind_val_label3.Size = New System.Drawing.Size(100, 12)
+        Me.maininc_chi_edu_kind_val_label3.TabIndex = 12
+        Me.maininc_chi_edu_kind_val_label3.Text = "幼稚園"
+        '
+        'maininc_chi_edu_school_val_label3
+        '
+        Me.maininc_chi_edu_school_val_label3.AutoSize = True
+        Me.maininc_chi_edu_school_val_label3.Location = New System.Drawing.Point(5, 24)
+        Me.maininc_chi_edu_school_val_label3.Name = "maininc_chi_edu_school_val_label3"
+        Me.maininc_chi_edu_school_val_label3.Size = New System.Drawing.Size(60, 12)
+        Me.maininc_chi_edu_school_val_label3.TabIndex = 13
+        Me.maininc_chi_edu_school_val_label3.Text = "教育費"
+        '
+        'maininc_chi_edu_ele_school_val3
+        '
+        Me.maininc_chi_edu_ele_school_val3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_3BindingSource, "ele_school_val", True))
+        Me.maininc_chi_edu_ele_school_val3.Location = New System.Drawing.Point(180, 19)
+        Me.maininc_chi_edu_ele_school_val3.Name = "maininc_chi_edu_ele_school_val3"
+        Me.maininc_chi_edu_ele_school_val3.Size = New System.Drawing.Size(58, 19)
+        Me.maininc_chi_edu_ele_school_val3.TabIndex = 14
+        '
+        'maininc_chi_edu_mid_school_val3
+        '
+        Me.maininc_chi_edu_mid_school_val3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_3BindingSource, "mid_school_val", True))
+        Me.maininc_chi_edu_mid_school_val3.Location = New System.Drawing.Point(290, 19)
+        Me.maininc_chi_edu_mid_school_val3.Name = "maininc_chi_edu_mid_school_val3"
+        Me.maininc_chi_edu_mid_school_val3.Size = New System.Drawing.Size(58, 19)
+        Me.maininc_chi_edu_mid_school_val3.TabIndex = 15
+        '
+        'maininc_chi_edu_high_school_val3
+        '
+        Me.maininc_chi_edu_high_school_val3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_3BindingSource, "high_school_val", True))
+        Me.maininc_chi_edu_high_school_val3.Location = New System.Drawing.Point(400, 19)
+        Me.maininc_chi_edu_high_school_val3.Name = "maininc_chi_edu_high_school_val3"
+        Me.maininc_chi_edu_high_school_val3.Size = New System.Drawing.Size(58, 19)
+        Me.maininc_chi_edu_high_school_val3.TabIndex = 16
+        '
+        'maininc_chi_edu_school_test_val_btn3
+        '
+        Me.maininc_chi_edu_school_test_val_btn3.Location = New System.Drawing.Point(620, 17)
+        Me.maininc_chi_edu_school_test_val_btn3.Name = "maininc_chi_edu_school_test_val_btn3"
+        Me.maininc_chi_edu_school_test_val_btn3.Size = New System.Drawing.Size(100, 23)
+        Me.maininc_chi_edu_school_test_val_btn3.TabIndex = 17
+        Me.maininc_chi_edu_school_test_val_btn3.Text = "教育費参考資料"
+        Me.maininc_chi_edu_school_test_val_btn3.UseVisualStyleBackColor = True
+        '
+        'maininc_chi_edu_school_type_panel3
+        '
+        Me.maininc_chi_edu_school_type_panel3.Controls.Add(Me.maininc_chi_edu_area_mno3)
+        Me.maininc_chi_edu_school_type_panel3.Controls.Add(Me.maininc_chi_edu_area_label3)
+        Me.maininc_chi_edu_school_type_panel3.Controls.Add(Me.maininc_chi_edu_study_mno3)
+        Me.maininc_chi_edu_school_type_panel3.Controls.Add(Me.maininc_chi_edu_colleges_label3)
+        Me.maininc_chi_edu_school_type_panel3.Controls.Add(Me.maininc_chi_edu_college_mno3)
+        Me.maininc_chi_edu_school_type_panel3.Controls.Add(Me.maininc_chi_edu_high_school_mno3)
+        Me.maininc_chi_edu_school_type_panel3.Controls.Add(Me.maininc_chi_edu_mid_school_mno3)
+        Me.maininc_chi_edu_school_type_panel3.Controls.Add(Me.maininc_chi_edu_ele_school_mno3)
+        Me.maininc_chi_edu_school_type_panel3.Controls.Add(Me.maininc_chi_edu_kind_school_mno3)
+        Me.maininc_chi_edu_school_type_panel3.Controls.Add(Me.maininc_chi_edu_school_type_label3)
+        Me.maininc_chi_edu_school_type_panel3.Controls.Add(Me.maininc_chi_edu_college_label3)
+        Me.maininc_chi_edu_school_type_panel3.Controls.Add(Me.maininc_chi_edu_high_school_label3)
+        Me.maininc_chi_edu_school_type_panel3.Controls.Add(Me.maininc_chi_edu_mid_school_label3)
+        Me.maininc_chi_edu_school_type_panel3.Controls.Add(Me.maininc_chi_edu_ele_school_label3)
+        Me.maininc_chi_edu_school_type_panel3.Controls.Add(Me.maininc_chi_edu_kind_school_label3)
+        Me.maininc_chi_edu_school_type_panel3.Location = New System.Drawing.Point(3, 26)
+        Me.maininc_chi_edu_school_type_panel3.Name = "maininc_chi_edu_school_type_panel3"
+        Me.maininc_chi_edu_school_type_panel3.Size = New System.Drawing.Size(941, 46)
+        Me.maininc_chi_edu_school_type_panel3.TabIndex = 10
+        '
+        'maininc_chi_edu_area_mno3
+        '
+        Me.maininc_chi_edu_area_mno3.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_3BindingSource, "area_mno", True))
+        Me.maininc_chi_edu_area_mno3.DataSource = Me.Areamst23BindingSource
+        Me.maininc_chi_edu_area_mno3.DisplayMember = "area_name"
+        Me.maininc_chi_edu_area_mno3.FormattingEnabled = True
+        Me.maininc_chi_edu_area_mno3.Location = New System.Drawing.Point(730, 19)
+        Me.maininc_chi_edu_area_mno3.Name = "maininc_chi_edu_area_mno3"
+        Me.maininc_chi_edu_area_mno3.Size = New System.Drawing.Size(100, 20)
+        Me.maininc_chi_edu_area_mno3.TabIndex = 0
+        Me.maininc_chi_edu_area_mno3.ValueMember = "area_name"
+        '
+        'maininc_chi_edu_area_label3
+        '
+        Me.maininc_chi_edu_area_label3.AutoSize = True
+        Me.maininc_chi_edu_area_label3.Location = New System.Drawing.Point(730, 3)
+        Me.maininc_chi_edu_area_label3.Name = "maininc_chi_edu_area_label3"
+        Me.maininc_chi_edu_area_label3.Size = New System.Drawing.Size(100, 12)
+        Me.maininc_chi_edu_area_label3.TabIndex = 1
+        Me.maininc_chi_edu_area_label3.Text = "住まい"
+        '
+        'maininc_chi_edu_study_mno3
+        '
+        Me.maininc_chi_edu_study_mno3.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_3BindingSource, "study_mno", True))
+        Me.maininc_chi_edu_study_mno3.DataSource = Me.Studymst23BindingSource
+        Me.maininc_chi_edu_study_mno3.DisplayMember = "study_name"
+        Me.maininc_chi_edu_study_mno3.FormattingEnabled = True
+        Me.maininc_chi_edu_study_mno3.Location = New System.Drawing.Point(620, 19)
+        Me.maininc_chi_edu_study_mno3.Name = "maininc_chi_edu_study_mno3"
+        Me.maininc_chi_edu_study_mno3.Size = New System.Drawing.Size(100, 20)
+        Me.maininc_chi_edu_study_mno3.TabIndex = 2
+        Me.maininc_chi_edu_study_mno3.ValueMember = "study_name"
+        '
+        'maininc_chi_edu_colleges_label3
+        '
+        Me.maininc_chi_edu_colleges_label3.AutoSize = True
+        Me.maininc_chi_edu_colleges_label3.Location = New System.Drawing.Point(620, 3)
+        Me.maininc_chi_edu_colleges_label3.Name = "maininc_chi_edu_colleges_label3"
+        Me.maininc_chi_edu_colleges_label3.Size = New System.Drawing.Size(100, 12)
+        Me.maininc_chi_edu_colleges_label3.TabIndex = 3
+        Me.maininc_chi_edu_colleges_label3.Text = "学部"
+        '
+        'maininc_chi_edu_college_mno3
+        '
+        Me.maininc_chi_edu_college_mno3.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_3BindingSource, "collenge_mno", True))
+        Me.maininc_chi_edu_college_mno3.DataSource = Me.Collengemst23BindingSource
+        Me.maininc_chi_edu_college_mno3.DisplayMember = "collenge_name"
+        Me.maininc_chi_edu_college_mno3.FormattingEnabled = True
+        Me.maininc_chi_edu_college_mno3.Location = New System.Drawing.Point(510, 19)
+        Me.maininc_chi_edu_college_mno3.Name = "maininc_chi_edu_college_mno3"
+        Me.maininc_chi_edu_college_mno3.Size = New System.Drawing.Size(100, 20)
+        Me.maininc_chi_edu_college_mno3.TabIndex = 4
+        Me.maininc_chi_edu_college_mno3.ValueMember = "collenge_name"
+        '
+        'maininc_chi_edu_high_school_mno3
+        '
+        Me.maininc_chi_edu_high_school_mno3.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_3BindingSource, "high_school_mno", True))
+        Me.maininc_chi_edu_high_school_mno3.DataSource = Me.Schoolmstmi2BindingSource
+        Me.maininc_chi_edu_high_school_mno3.DisplayMember = "school_name"
+        Me.maininc_chi_edu_high_school_mno3.FormattingEnabled = True
+        Me.maininc_chi_edu_high_school_mno3.Location = New System.Drawing.Point(400, 19)
+        Me.maininc_chi_edu_high_school_mno3.Name = "maininc_chi_edu_high_school_mno3"
+        Me.maininc_chi_edu_high_school_mno3.Size = New System.Drawing.Size(100, 20)
+        Me.maininc_chi_edu_high_school_mno3.TabIndex = 5
+        Me.maininc_chi_edu_high_school_mno3.ValueMember = "school_name"
+        '
+        'maininc_chi_edu_mid_school_mno3
+        '
+        Me.maininc_chi_edu_mid_school_mno3.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_3BindingSource, "mid_school_mno", True))
+        Me.maininc_chi_edu_mid_school_mno3.DataSource = Me.Schoolmstmi21BindingSource
+        Me.maininc_chi_edu_mid_school_mno3.DisplayMember = "school_name"
+        Me.maininc_chi_edu_mid_school_mno3.FormattingEnabled = True
+        Me.maininc_chi_edu_mid_school_mno3.Location = New System.Drawing.Point(290, 19)
+        Me.maininc_chi_edu_mid_school_mno3.Name = "maininc_chi_edu_mid_school_mno3"
+        Me.maininc_chi_edu_mid_school_mno3.Size = New System.Drawing.Size(100, 20)
+        Me.maininc_chi_edu_mid_school_mno3.TabIndex = 6
+        Me.maininc_chi_edu_mid_school_mno3.ValueMember = "school_name"
+        '
+        'maininc_chi_edu_ele_school_mno3
+        '
+        Me.maininc_chi_edu_ele_school_mno3.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_3BindingSource, "ele_school_mno", True))
+        Me.maininc_chi_edu_ele_school_mno3.DataSource = Me.Schoolmstmi22BindingSource
+        Me.maininc_chi_edu_ele_school_mno3.DisplayMember = "school_name"
+        Me.maininc_chi_edu_ele_school_mno3.FormattingEnabled = True
+        Me.maininc_chi_edu_ele_school_mno3.Location = New System.Drawing.Point(180, 19)
+        Me.maininc_chi_edu_ele_school_mno3.Name = "maininc_chi_edu_ele_school_mno3"
+        Me.maininc_chi_edu_ele_school_mno3.Size = New System.Drawing.Size(100, 20)
+        Me.maininc_chi_edu_ele_school_mno3.TabIndex = 7
+        Me.maininc_chi_edu_ele_school_mno3.ValueMember = "school_name"
+        '
+        'maininc_chi_edu_kind_school_mno3
+        '
+        Me.maininc_chi_edu_kind_school_mno3.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_3BindingSource, "kind_school_mno", True))
+        Me.maininc_chi_edu_kind_school_mno3.DataSource = Me.Schoolmstmi23BindingSource
+        Me.maininc_chi_edu_kind_school_mno3.DisplayMember = "school_name"
+        Me.maininc_chi_edu_kind_school_mno3.FormattingEnabled = True
+        Me.maininc_chi_edu_kind_school_mno3.Location = New System.Drawing.Point(70, 19)
+        Me.maininc_chi_edu_kind_school_mno3.Name = "maininc_chi_edu_kind_school_mno3"
+        Me.maininc_chi_edu_kind_school_mno3.Size = New System.Drawing.Size(100, 20)
+        Me.maininc_chi_edu_kind_school_mno3.TabIndex = 8
+        Me.maininc_chi_edu_kind_school_mno3.ValueMember = "school_name"
+        '
+        'maininc_chi_edu_school_type_label3
+        '
+        Me.maininc_chi_edu_school_type_label3.AutoSize = True
+        Me.maininc_chi_edu_school_type_label3.Location = New System.Drawing.Point(5, 24)
+        Me.maininc_chi_edu_school_type_label3.Name = "maininc_chi_edu_school_type_label3"
+        Me.maininc_chi_edu_school_type_label3.Size = New System.Drawing.Size(60, 12)
+        Me.maininc_chi_edu_school_type_label3.TabIndex = 9
+        Me.maininc_chi_edu_school_type_label3.Text = "学校種別"
+        '
+        'maininc_chi_edu_college_label3
+        '
+        Me.maininc_chi_edu_college_label3.AutoSize = True
+        Me.maininc_chi_edu_college_label3.Location = New System.Drawing.Point(510, 3)
+        Me.maininc_chi_edu_college_label3.Name = "maininc_chi_edu_college_label3"
+        Me.maininc_chi_edu_college_label3.Size = New System.Drawing.Size(100, 12)
+        Me.maininc_chi_edu_college_label3.TabIndex = 10
+        Me.maininc_chi_edu_college_label3.Text = "大学"
+        '
+        'maininc_chi_edu_high_school_label3
+        '
+        Me.maininc_chi_edu_high_school_label3.AutoSize = True
+        Me.maininc_chi_edu_high_school_label3.Location = New System.Drawing.Point(400, 3)
+        Me.maininc_chi_edu_high_school_label3.Name = "maininc_chi_edu_high_school_label3"
+        Me.maininc_chi_edu_high_school_label3.Size = New System.Drawing.Size(100, 12)
+        Me.maininc_chi_edu_high_school_label3.TabIndex = 11
+        Me.maininc_chi_edu_high_school_label3.Text = "高校"
+        '
+        'maininc_chi_edu_mid_school_label3
+        '
+        Me.maininc_chi_edu_mid_school_label3.AutoSize = True
+        Me.maininc_chi_edu_mid_school_label3.Location = New System.Drawing.Point(290, 3)
+        Me.maininc_chi_edu_mid_school_label3.Name = "maininc_chi_edu_mid_school_label3"
+        Me.maininc_chi_edu_mid_school_label3.Size = New System.Drawing.Size(100, 12)
+        Me.maininc_chi_edu_mid_school_label3.TabIndex = 12
+        Me.maininc_chi_edu_mid_school_label3.Text = "中学校"
+        '
+        'maininc_chi_edu_ele_school_label3
+        '
+        Me.maininc_chi_edu_ele_school_label3.AutoSize = True
+        Me.maininc_chi_edu_ele_school_label3.Location = New System.Drawing.Point(180, 3)
+        Me.maininc_chi_edu_ele_school_label3.Name = "maininc_chi_edu_ele_school_label3"
+        Me.maininc_chi_edu_ele_school_label3.Size = New System.Drawing.Size(100, 12)
+        Me.maininc_chi_edu_ele_school_label3.TabIndex = 13
+        Me.maininc_chi_edu_ele_school_label3.Text = "小学校"
+        '
+        'maininc_chi_edu_kind_school_label3
+        '
+        Me.maininc_chi_edu_kind_school_label3.AutoSize = True
+        Me.maininc_chi_edu_kind_school_label3.Location = New System.Drawing.Point(70, 3)
+        Me.maininc_chi_edu_kind_school_label3.Name = "maininc_chi_edu_kind_school_label3"
+        Me.maininc_chi_edu_kind_school_label3.Size = New System.Drawing.Size(100, 12)
+        Me.maininc_chi_edu_kind_school_label3.TabIndex = 14
+        Me.maininc_chi_edu_kind_school_label3.Text = "幼稚園"
+        '
+        'maininc_chi_edu_all_val_panel3
+        '
+        Me.maininc_chi_edu_all_val_panel3.Controls.Add(Me.maininc_chi_edu_all_vals_label3)
+        Me.maininc_chi_edu_all_val_panel3.Controls.Add(Me.maininc_chi_edu_all_val_label3)
+        Me.maininc_chi_edu_all_val_panel3.Controls.Add(Me.maininc_chi_edu_all_upval_label3)
+        Me.maininc_chi_edu_all_val_panel3.Location = New System.Drawing.Point(851, 74)
+        Me.maininc_chi_edu_all_val_panel3.Name = "maininc_chi_edu_all_val_panel3"
+        Me.maininc_chi_edu_all_val_panel3.Size = New System.Drawing.Size(91, 46)
+        Me.maininc_chi_edu_all_val_panel3.TabIndex = 11
+        '
+        'maininc_chi_edu_all_vals_label3
+        '
+        Me.maininc_chi_edu_all_vals_label3.AutoSize = True
+        Me.maininc_chi_edu_all_vals_label3.Location = New System.Drawing.Point(3, 3)
+        Me.maininc_chi_edu_all_vals_label3.Name = "maininc_chi_edu_all_vals_label3"
+        Me.maininc_chi_edu_all_vals_label3.Size = New System.Drawing.Size(60, 12)
+        Me.maininc_chi_edu_all_vals_label3.TabIndex = 0
+        Me.maininc_chi_edu_all_vals_label3.Text = "合計金額"
+        '
+        'maininc_chi_edu_all_val_label3
+        '
+        Me.maininc_chi_edu_all_val_label3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_3BindingSource, "all_val", True))
+        Me.maininc_chi_edu_all_val_label3.Location = New System.Drawing.Point(3, 17)
+        Me.maininc_chi_edu_all_val_label3.Name = "maininc_chi_edu_all_val_label3"
+        Me.maininc_chi_edu_all_val_label3.Size = New System.Drawing.Size(80, 12)
+        Me.maininc_chi_edu_all_val_label3.TabIndex = 1
+        '
+        'maininc_chi_edu_all_upval_label3
+        '
+        Me.maininc_chi_edu_all_upval_label3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_3BindingSource, "upall_val", True))
+        Me.maininc_chi_edu_all_upval_label3.Location = New System.Drawing.Point(3, 30)
+        Me.maininc_chi_edu_all_upval_label3.Name = "maininc_chi_edu_all_upval_label3"
+        Me.maininc_chi_edu_all_upval_label3.Size = New System.Drawing.Size(80, 12)
+        Me.maininc_chi_edu_all_upval_label3.TabIndex = 2
+        '
+        'maininc_chi_edu4
+        '
+        Me.maininc_chi_edu4.Controls.Add(Me.maininc_chi_edu_grade_label4)
+        Me.maininc_chi_edu4.Controls.Add(Me.maininc_chi_edu_year_label4)
+        Me.maininc_chi_edu4.Controls.Add(Me.maininc_chi_edu_year_text4)
+        Me.maininc_chi_edu4.Controls.Add(Me.maininc_chi_edu_status_label4)
+        Me.maininc_chi_edu4.Controls.Add(Me.maininc_chi_edu_status_combo4)
+        Me.maininc_chi_edu4.Controls.Add(Me.maininc_chi_edu_fs_age_label4)
+        Me.maininc_chi_edu4.Controls.Add(Me.maininc_chi_edu_age_label4)
+        Me.maininc_chi_edu4.Controls.Add(Me.maininc_chi_edu_fsno_label4)
+        Me.maininc_chi_edu4.Controls.Add(Me.maininc_chi_edu_fsno_text4)
+        Me.maininc_chi_edu4.Controls.Add(Me.maininc_chi_edu_school_val_panel4)
+        Me.maininc_chi_edu4.Controls.Add(Me.maininc_chi_edu_school_type_panel4)
+        Me.maininc_chi_edu4.Controls.Add(Me.maininc_chi_edu_all_val_panel4)
+        Me.maininc_chi_edu4.Dock = System.Windows.Forms.DockStyle.Top
+        Me.maininc_chi_edu4.Location = New System.Drawing.Point(6, 422)
+        Me.maininc_chi_edu4.Name = "maininc_chi_edu4"
+        Me.maininc_chi_edu4.Size = New System.Drawing.Size(951, 124)
+        Me.maininc_chi_edu4.TabIndex = 5
+        '
+        'maininc_chi_edu_grade_label4
+        '
+        Me.maininc_chi_edu_grade_label4.AutoSize = True
+        Me.maininc_chi_edu_grade_label4.Location = New System.Drawing.Point(413, 8)
+        Me.maininc_chi_edu_grade_label4.Name = "maininc_chi_edu_grade_label4"
+        Me.maininc_chi_edu_grade_label4.Size = New System.Drawing.Size(30, 12)
+        Me.maininc_chi_edu_grade_label4.TabIndex = 0
+        Me.maininc_chi_edu_grade_label4.Text = "年生"
+        '
+        'maininc_chi_edu_year_label4
+        '
+        Me.maininc_chi_edu_year_label4.AutoSize = True
+        Me.maininc_chi_edu_year_label4.Location = New System.Drawing.Point(351, 8)
+        Me.maininc_chi_edu_year_label4.Name = "maininc_chi_edu_year_label4"
+        Me.maininc_chi_edu_year_label4.Size = New System.Drawing.Size(30, 12)
+        Me.maininc_chi_edu_year_label4.TabIndex = 1
+        Me.maininc_chi_edu_year_label4.Text = "学年"
+        '
+        'maininc_chi_edu_year_text4
+        '
+        Me.maininc_chi_edu_year_text4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_4BindingSource, "sch_status_grade", True))
+        Me.maininc_chi_edu_year_text4.Location = New System.Drawing.Point(387, 8)
+        Me.maininc_chi_edu_year_text4.Name = "maininc_chi_edu_year_text4"
+        Me.maininc_chi_edu_year_text4.Size = New System.Drawing.Size(20, 12)
+        Me.maininc_chi_edu_year_text4.TabIndex = 2
+        '
+        'maininc_chi_edu_status_label4
+        '
+        Me.maininc_chi_edu_status_label4.AutoSize = True
+        Me.maininc_chi_edu_status_label4.Location = New System.Drawing.Point(229, 8)
+        Me.maininc_chi_edu_status_label4.Name = "maininc_chi_edu_status_label4"
+        Me.maininc_chi_edu_status_label4.Size = New System.Drawing.Size(50, 12)
+        Me.maininc_chi_edu_status_label4.TabIndex = 3
+        Me.maininc_chi_edu_status_label4.Text = "就学状況"
+        '
+        'maininc_chi_edu_status_combo4
+        '
+        Me.maininc_chi_edu_status_combo4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_4BindingSource, "sch_status_mno", True))
+        Me.maininc_chi_edu_status_combo4.Location = New System.Drawing.Point(285, 8)
+        Me.maininc_chi_edu_status_combo4.Name = "maininc_chi_edu_status_combo4"
+        Me.maininc_chi_edu_status_combo4.Size = New System.Drawing.Size(60, 12)
+        Me.maininc_chi_edu_status_combo4.TabIndex = 4
+        '
+        'maininc_chi_edu_fs_age_label4
+        '
+        Me.maininc_chi_edu_fs_age_label4.AutoSize = True
+        Me.maininc_chi_edu_fs_age_label4.Location = New System.Drawing.Point(183, 8)
+        Me.maininc_chi_edu_fs_age_label4.Name = "maininc_chi_edu_fs_age_label4"
+        Me.maininc_chi_edu_fs_age_label4.Size = New System.Drawing.Size(40, 12)
+        Me.maininc_chi_edu_fs_age_label4.TabIndex = 5
+        '
+        'maininc_chi_edu_age_label4
+        '
+        Me.maininc_chi_edu_age_label4.AutoSize = True
+        Me.maininc_chi_edu_age_label4.Location = New System.Drawing.Point(147, 8)
+        Me.maininc_chi_edu_age_label4.Name = "maininc_chi_edu_age_label4"
+        Me.maininc_chi_edu_age_label4.Size = New System.Drawing.Size(30, 12)
+        Me.maininc_chi_edu_age_label4.TabIndex = 6
+        Me.maininc_chi_edu_age_label4.Text = "年齢"
+        '
+        'maininc_chi_edu_fsno_label4
+        '
+        Me.maininc_chi_edu_fsno_label4.AutoSize = True
+        Me.maininc_chi_edu_fsno_label4.Location = New System.Drawing.Point(5, 8)
+        Me.maininc_chi_edu_fsno_label4.Name = "maininc_chi_edu_fsno_label4"
+        Me.maininc_chi_edu_fsno_label4.Size = New System.Drawing.Size(40, 12)
+        Me.maininc_chi_edu_fsno_label4.TabIndex = 7
+        Me.maininc_chi_edu_fsno_label4.Text = "お子様"
+        '
+        'maininc_chi_edu_fsno_text4
+        '
+        Me.maininc_chi_edu_fsno_text4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_4BindingSource, "child_edu_fs_no", True))
+        Me.maininc_chi_edu_fsno_text4.Location = New System.Drawing.Point(51, 8)
+        Me.maininc_chi_edu_fsno_text4.Name = "maininc_chi_edu_fsno_text4"
+        Me.maininc_chi_edu_fsno_text4.Size = New System.Drawing.Size(90, 12)
+        Me.maininc_chi_edu_fsno_text4.TabIndex = 8
+        '
+        'maininc_chi_edu_school_val_panel4
+        '
+        Me.maininc_chi_edu_school_val_panel4.Controls.Add(Me.maininc_chi_edu_kind_school_val4)
+        Me.maininc_chi_edu_school_val_panel4.Controls.Add(Me.maininc_chi_edu_colleges_val_label4)
+        Me.maininc_chi_edu_school_val_panel4.Controls.Add(Me.maininc_chi_edu_college_val_det_btn4)
+        Me.maininc_chi_edu_school_val_panel4.Controls.Add(Me.maininc_chi_edu_college_val_label4)
+        Me.maininc_chi_edu_school_val_panel4.Controls.Add(Me.maininc_chi_edu_high_val_det_btn4)
+        Me.maininc_chi_edu_school_val_panel4.Controls.Add(Me.maininc_chi_edu_high_val_label4)
+        Me.maininc_chi_edu_school_val_panel4.Controls.Add(Me.maininc_chi_edu_mid_val_det_btn4)
+        Me.maininc_chi_edu_school_val_panel4.Controls.Add(Me.maininc_chi_edu_mid_val_label4)
+        Me.maininc_chi_edu_school_val_panel4.Controls.Add(Me.maininc_chi_edu_ele_val_det_btn4)
+        Me.maininc_chi_edu_school_val_panel4.Controls.Add(Me.maininc_chi_edu_ele_val_label4)
+        Me.maininc_chi_edu_school_val_panel4.Controls.Add(Me.maininc_chi_edu_kind_val_det_btn4)
+        Me.maininc_chi_edu_school_val_panel4.Controls.Add(Me.maininc_chi_edu_kind_val_label4)
+        Me.maininc_chi_edu_school_val_panel4.Controls.Add(Me.maininc_chi_edu_school_val_label4)
+        Me.maininc_chi_edu_school_val_panel4.Controls.Add(Me.maininc_chi_edu_ele_school_val4)
+        Me.maininc_chi_edu_school_val_panel4.Controls.Add(Me.maininc_chi_edu_mid_school_val4)
+        Me.maininc_chi_edu_school_val_panel4.Controls.Add(Me.maininc_chi_edu_high_school_val4)
+        Me.maininc_chi_edu_school_val_panel4.Controls.Add(Me.maininc_chi_edu_college_school_val4)
+        Me.maininc_chi_edu_school_val_panel4.Controls.Add(Me.maininc_chi_edu_school_test_val_btn4)
+        Me.maininc_chi_edu_school_val_panel4.Location = New System.Drawing.Point(3, 74)
+        Me.maininc_chi_edu_school_val_panel4.Name = "maininc_chi_edu_school_val_panel4"
+        Me.maininc_chi_edu_school_val_panel4.Size = New System.Drawing.Size(845, 46)
+        Me.maininc_chi_edu_school_val_panel4.TabIndex = 9
+        '
+        'maininc_chi_edu_kind_school_val4
+        '
+        Me.maininc_chi_edu_kind_school_val4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_4BindingSource, "kind_school_val", True))
+        Me.maininc_chi_edu_kind_school_val4.Location = New System.Drawing.Point(70, 19)
+        Me.maininc_chi_edu_kind_school_val4.Name = "maininc_chi_edu_kind_school_val4"
+        Me.maininc_chi_edu_kind_school_val4.Size = New System.Drawing.Size(58, 19)
+        Me.maininc_chi_edu_kind_school_val4.TabIndex = 0
+        '
+        'maininc_chi_edu_colleges_val_label4
+        '
+        Me.maininc_chi_edu_colleges_val_label4.AutoSize = True
+        Me.maininc_chi_edu_colleges_val_label4.Location = New System.Drawing.Point(620, 3)
+        Me.maininc_chi_edu_colleges_val_label4.Name = "maininc_chi_edu_colleges_val_label4"
+        Me.maininc_chi_edu_colleges_val_label4.Size = New System.Drawing.Size(100, 12)
+        Me.maininc_chi_edu_colleges_val_label4.TabIndex = 1
+        Me.maininc_chi_edu_colleges_val_label4.Text = "大学等"
+        '
+        'maininc_chi_edu_college_val_det_btn4
+        '
+        Me.maininc_chi_edu_college_val_det_btn4.Location = New System.Drawing.Point(570, 18)
+        Me.maininc_chi_edu_college_val_det_btn4.Name = "maininc_chi_edu_college_val_det_btn4"
+        Me.maininc_chi_edu_college_val_det_btn4.Size = New System.Drawing.Size(40, 21)
+        Me.maininc_chi_edu_college_val_det_btn4.TabIndex = 2
+        Me.maininc_chi_edu_college_val_det_btn4.Text = "詳細"
+        Me.maininc_chi_edu_college_val_det_btn4.UseVisualStyleBackColor = True
+        '
+        'maininc_chi_edu_college_val_label4
+        '
+        Me.maininc_chi_edu_college_val_label4.AutoSize = True
+        Me.maininc_chi_edu_college_val_label4.Location = New System.Drawing.Point(510, 3)
+        Me.maininc_chi_edu_college_val_label4.Name = "maininc_chi_edu_college_val_label4"
+        Me.maininc_chi_edu_college_val_label4.Size = New System.Drawing.Size(100, 12)
+        Me.maininc_chi_edu_college_val_label4.TabIndex = 3
+        Me.maininc_chi_edu_college_val_label4.Text = "大学"
+        '
+        'maininc_chi_edu_high_val_det_btn4
+        '
+        Me.maininc_chi_edu_high_val_det_btn4.Location = New System.Drawing.Point(460, 18)
+        Me.maininc_chi_edu_high_val_det_btn4.Name = "maininc_chi_edu_high_val_det_btn4"
+        Me.maininc_chi_edu_high_val_det_btn4.Size = New System.Drawing.Size(40, 21)
+        Me.maininc_chi_edu_high_val_det_btn4.TabIndex = 4
+        Me.maininc_chi_edu_high_val_det_btn4.Text = "詳細"
+        Me.maininc_chi_edu_high_val_det_btn4.UseVisualStyleBackColor = True
+        '
+        'maininc_chi_edu_high_val_label4
+        '
+        Me.maininc_chi_edu_high_val_label4.AutoSize = True
+        Me.maininc_chi_edu_high_val_label4.Location = New System.Drawing.Point(400, 3)
+        Me.maininc_chi_edu_high_val_label4.Name = "maininc_chi_edu_high_val_label4"
+        Me.maininc_chi_edu_high_val_label4.Size = New System.Drawing.Size(100, 12)
+        Me.maininc_chi_edu_high_val_label4.TabIndex = 5
+        Me.maininc_chi_edu_high_val_label4.Text = "高校"
+        '
+        'maininc_chi_edu_mid_val_det_btn4
+        '
+        Me.maininc_chi_edu_mid_val_det_btn4.Location = New System.Drawing.Point(350, 18)
+        Me.maininc_chi_edu_mid_val_det_btn4.Name = "maininc_chi_edu_mid_val_det_btn4"
+        Me.maininc_chi_edu_mid_val_det_btn4.Size = New System.Drawing.Size(40, 21)
+        Me.maininc_chi_edu_mid_val_det_btn4.TabIndex = 6
+        Me.maininc_chi_edu_mid_val_det_btn4.Text = "詳細"
+        Me.maininc_chi_edu_mid_val_det_btn4.UseVisualStyleBackColor = True
+        '
+        'maininc_chi_edu_mid_val_label4
+        '
+        Me.maininc_chi_edu_mid_val_label4.AutoSize = True
+        Me.maininc_chi_edu_mid_val_label4.Location = New System.Drawing.Point(290, 3)
+        Me.maininc_chi_edu_mid_val_label4.Name = "maininc_chi_edu_mid_val_label4"
+        Me.maininc_chi_edu_mid_val_label4.Size = New System.Drawing.Size(100, 12)
+        Me.maininc_chi_edu_mid_val_label4.TabIndex = 7
+        Me.maininc_chi_edu_mid_val_label4.Text = "中学校"
+        '
+        'maininc_chi_edu_ele_val_det_btn4
+        '
+        Me.maininc_chi_edu_ele_val_det_btn4.Location = New System.Drawing.Point(240, 18)
+        Me.maininc_chi_edu_ele_val_det_btn4.Name = "maininc_chi_edu_ele_val_det_btn4"
+        Me.maininc_chi_edu_ele_val_det_btn4.Size = New System.Drawing.Size(40, 21)
+        Me.maininc_chi_edu_ele_val_det_btn4.TabIndex = 8
+        Me.maininc_chi_edu_ele_val_det_btn4.Text = "詳細"
+        Me.maininc_chi_edu_ele_val_det_btn4.UseVisualStyleBackColor = True
+        '
+        'maininc_chi_edu_ele_val_label4
+        '
+        Me.maininc_chi_edu_ele_val_label4.AutoSize = True
+        Me.maininc_chi_edu_ele_val_label4.Location = New System.Drawing.Point(180, 3)
+        Me.maininc_chi_edu_ele_val_label4.Name = "maininc_chi_edu_ele_val_label4"
+        Me.maininc_chi_edu_ele_val_label4.Size = New System.Drawing.Size(100, 12)
+        Me.maininc_chi_edu_ele_val_label4.TabIndex = 9
+        Me.maininc_chi_edu_ele_val_label4.Text = "小学校"
+        '
+        'maininc_chi_edu_kind_val_det_btn4
+        '
+        Me.maininc_chi_edu_kind_val_det_btn4.Location = New System.Drawing.Point(130, 18)
+        Me.maininc_chi_edu_kind_val_det_btn4.Name = "maininc_chi_edu_kind_val_det_btn4"
+        Me.maininc_chi_edu_kind_val_det_btn4.Size = New System.Drawing.Size(40, 21)
+        Me.maininc_chi_edu_kind_val_det_btn4.TabIndex = 10
+        Me.maininc_chi_edu_kind_val_det_btn4.Text = "詳細"
+        Me.maininc_chi_edu_kind_val_det_btn4.UseVisualStyleBackColor = True
+        '
+        'maininc_chi_edu_kind_val_label4
+        '
+        Me.maininc_chi_edu_kind_val_label4.AutoSize = True
+        Me.maininc_chi_edu_kind_val_label4.Location = New System.Drawing.Point(70, 3)
+        Me.maininc_chi_edu_kind_val_label4.Name = "maininc_chi_edu_kind_val_label4"
+        Me.maininc_chi_edu_kind_val_label4.Size = New System.Drawing.Size(100, 12)
+        Me.maininc_chi_edu_kind_val_label4.TabIndex = 11
+        Me.maininc_chi_edu_kind_val_label4.Text = "幼稚園"
+        '
+        'maininc_chi_edu_school_val_label4
+        '
+        Me.maininc_chi_edu_school_val_label4.AutoSize = True
+        Me.maininc_chi_edu_school_val_label4.Location = New System.Drawing.Point(5, 24)
+        Me.maininc_chi_edu_school_val_label4.Name = "maininc_chi_edu_school_val_label4"
+        Me.maininc_chi_edu_school_val_label4.Size = New System.Drawing.Size(60, 12)
+        Me.maininc_chi_edu_school_val_label4.TabIndex = 12
+        Me.maininc_chi_edu_school_val_label4.Text = "教育費"
+        '
+        'maininc_chi_edu_ele_school_val4
+        '
+        Me.maininc_chi_edu_ele_school_val4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_4BindingSource, "ele_school_val", True))
+        Me.maininc_chi_edu_ele_school_val4.Location = New System.Drawing.Point(180, 19)
+        Me.maininc_chi_edu_ele_school_val4.Name = "maininc_chi_edu_ele_school_val4"
+        Me.maininc_chi_edu_ele_school_val4.Size = New System.Drawing.Size(58, 19)
+        Me.maininc_chi_edu_ele_school_val4.TabIndex = 13
+        '
+        'maininc_chi_edu_mid_school_val4
+        '
+        Me.maininc_chi_edu_mid_school_val4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_4BindingSource, "mid_school_val", True))
+        Me.maininc_chi_edu_mid_school_val4.Location = New System.Drawing.Point(290, 19)
+        Me.maininc_chi_edu_mid_school_val4.Name = "maininc_chi_edu_mid_school_val4"
+        Me.maininc_chi_edu_mid_school_val4.Size = New System.Drawing.Size(58, 19)
+        Me.maininc_chi_edu_mid_school_val4.TabIndex = 14
+        '
+        'maininc_chi_edu_high_school_val4
+        '
+        Me.maininc_chi_edu_high_school_val4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_4BindingSource, "high_school_val", True))
+        Me.maininc_chi_edu_high_school_val4.Location = New System.Drawing.Point(400, 19)
+        Me.maininc_chi_edu_high_school_val4.Name = "maininc_chi_edu_high_school_val4"
+        Me.maininc_chi_edu_high_school_val4.Size = New System.Drawing.Size(58, 19)
+        Me.maininc_chi_edu_high_school_val4.TabIndex = 15
+        '
+        'maininc_chi_edu_college_school_val4
+        '
+        Me.maininc_chi_edu_college_school_val4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_4BindingSource, "univ_school_val", True))
+        Me.maininc_chi_edu_college_school_val4.Location = New System.Drawing.Point(510, 19)
+        Me.maininc_chi_edu_college_school_val4.Name = "maininc_chi_edu_college_school_val4"
+        Me.maininc_chi_edu_college_school_val4.Size = New System.Drawing.Size(58, 19)
+        Me.maininc_chi_edu_college_school_val4.TabIndex = 16
+        '
+        'maininc_chi_edu_school_test_val_btn4
+        '
+        Me.maininc_chi_edu_school_test_val_btn4.Location = New System.Drawing.Point(620, 17)
+        Me.maininc_chi_edu_school_test_val_btn4.Name = "maininc_chi_edu_school_test_val_btn4"
+        Me.maininc_chi_edu_school_test_val_btn4.Size = New System.Drawing.Size(100, 23)
+        Me.maininc_chi_edu_school_test_val_btn4.TabIndex = 17
+        Me.maininc_chi_edu_school_test_val_btn4.Text = "教育費参考資料"
+        Me.maininc_chi_edu_school_test_val_btn4.UseVisualStyleBackColor = True
+        '
+        'maininc_chi_edu_school_type_panel4
+        '
+        Me.maininc_chi_edu_school_type_panel4.Controls.Add(Me.maininc_chi_edu_area_mno4)
+        Me.maininc_chi_edu_school_type_panel4.Controls.Add(Me.maininc_chi_edu_area_label4)
+        Me.maininc_chi_edu_school_type_panel4.Controls.Add(Me.maininc_chi_edu_study_mno4)
+        Me.maininc_chi_edu_school_type_panel4.Controls.Add(Me.maininc_chi_edu_colleges_label4)
+        Me.maininc_chi_edu_school_type_panel4.Controls.Add(Me.maininc_chi_edu_college_mno4)
+        Me.maininc_chi_edu_school_type_panel4.Controls.Add(Me.maininc_chi_edu_high_school_mno4)
+        Me.maininc_chi_edu_school_type_panel4.Controls.Add(Me.maininc_chi_edu_mid_school_mno4)
+        Me.maininc_chi_edu_school_type_panel4.Controls.Add(Me.maininc_chi_edu_ele_school_mno4)
+        Me.maininc_chi_edu_school_type_panel4.Controls.Add(Me.maininc_chi_edu_kind_school_mno4)
+        Me.maininc_chi_edu_school_type_panel4.Controls.Add(Me.maininc_chi_edu_school_type_label4)
+        Me.maininc_chi_edu_school_type_panel4.Controls.Add(Me.maininc_chi_edu_college_label4)
+        Me.maininc_chi_edu_school_type_panel4.Controls.Add(Me.maininc_chi_edu_high_school_label4)
+        Me.maininc_chi_edu_school_type_panel4.Controls.Add(Me.maininc_chi_edu_mid_school_label4)
+        Me.maininc_chi_edu_school_type_panel4.Controls.Add(Me.maininc_chi_edu_ele_school_label4)
+        Me.maininc_chi_edu_school_type_panel4.Controls.Add(Me.maininc_chi_edu_kind_school_label4)
+        Me.maininc_chi_edu_school_type_panel4.Location = New System.Drawing.Point(3, 26)
+        Me.maininc_chi_edu_school_type_panel4.Name = "maininc_chi_edu_school_type_panel4"
+        Me.maininc_chi_edu_school_type_panel4.Size = New System.Drawing.Size(941, 46)
+        Me.maininc_chi_edu_school_type_panel4.TabIndex = 10
+        '
+        'maininc_chi_edu_area_mno4
+        '
+        Me.maininc_chi_edu_area_mno4.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_4BindingSource, "area_mno", True))
+        Me.maininc_chi_edu_area_mno4.DataSource = Me.Areamst33BindingSource
+        Me.maininc_chi_edu_area_mno4.DisplayMember = "area_name"
+        Me.maininc_chi_edu_area_mno4.FormattingEnabled = True
+        Me.maininc_chi_edu_area_mno4.Location = New System.Drawing.Point(730, 19)
+        Me.maininc_chi_edu_area_mno4.Name = "maininc_chi_edu_area_mno4"
+        Me.maininc_chi_edu_area_mno4.Size = New System.Drawing.Size(100, 20)
+        Me.maininc_chi_edu_area_mno4.TabIndex = 0
+        Me.maininc_chi_edu_area_mno4.ValueMember = "area_name"
+        '
+        'maininc_chi_edu_area_label4
+        '
+        Me.maininc_chi_edu_area_label4.AutoSize = True
+        Me.maininc_chi_edu_area_label4.Location = New System.Drawing.Point(730, 3)
+        Me.maininc_chi_edu_area_label4.Name = "maininc_chi_edu_area_label4"
+        Me.maininc_chi_edu_area_label4.Size = New System.Drawing.Size(100, 12)
+        Me.maininc_chi_edu_area_label4.TabIndex = 1
+        Me.maininc_chi_edu_area_label4.Text = "住まい"
+        '
+        'maininc_chi_edu_study_mno4
+        '
+        Me.maininc_chi_edu_study_mno4.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_4BindingSource, "study_mno", True))
+        Me.maininc_chi_edu_study_mno4.DataSource = Me.Studymst33BindingSource
+        Me.maininc_chi_edu_study_mno4.DisplayMember = "study_name"
+        Me.maininc_chi_edu_study_mno4.FormattingEnabled = True
+        Me.maininc_chi_edu_study_mno4.Location = New System.Drawing.Point(620, 19)
+        Me.maininc_chi_edu_study_mno4.Name = "maininc_chi_edu_study_mno4"
+        Me.maininc_chi_edu_study_mno4.Size = New System.Drawing.Size(100, 20)
+        Me.maininc_chi_edu_study_mno4.TabIndex = 2
+        Me.maininc_chi_edu_study_mno4.ValueMember = "study_name"
+        '
+        'maininc_chi_edu_colleges_label4
+        '
+        Me.maininc_chi_edu_colleges_label4.AutoSize = True
+        Me.maininc_chi_edu_colleges_label4.Location = New System.Drawing.Point(620, 3)
+        Me.maininc_chi_edu_colleges_label4.Name = "maininc_chi_edu_colleges_label4"
+        Me.maininc_chi_edu_colleges_label4.Size = New System.Drawing.Size(100, 12)
+        Me.maininc_chi_edu_colleges_label4.TabIndex = 3
+        Me.maininc_chi_edu_colleges_label4.Text = "学部"
+        '
+        'maininc_chi_edu_college_mno4
+        '
+        Me.maininc_chi_edu_college_mno4.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_4BindingSource, "collenge_mno", True))
+        Me.maininc_chi_edu_college_mno4.DataSource = Me.Collengemst33BindingSource
+        Me.maininc_chi_edu_college_mno4.DisplayMember = "collenge_name"
+        Me.maininc_chi_edu_college_mno4.FormattingEnabled = True
+        Me.maininc_chi_edu_college_mno4.Location = New System.Drawing.Point(510, 19)
+        Me.maininc_chi_edu_college_mno4.Name = "maininc_chi_edu_college_mno4"
+        Me.maininc_chi_edu_college_mno4.Size = New System.Drawing.Size(100, 20)
+        Me.maininc_chi_edu_college_mno4.TabIndex = 4
+        Me.maininc_chi_edu_college_mno4.ValueMember = "collenge_name"
+        '
+        'maininc_chi_edu_high_school_mno4
+        '
+        Me.maininc_chi_edu_high_school_mno4.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_4BindingSource, "high_school_mno", True))
+        Me.maininc_chi_edu_high_school_mno4.DataSource = Me.Schoolmstmi3BindingSource
+        Me.maininc_chi_edu_high_school_mno4.DisplayMember = "school_name"
+        Me.maininc_chi_edu_high_school_mno4.FormattingEnabled = True
+        Me.maininc_chi_edu_high_school_mno4.Location = New System.Drawing.Point(400, 19)
+        Me.maininc_chi_edu_high_school_mno4.Name = "maininc_chi_edu_high_school_mno4"
+        Me.maininc_chi_edu_high_school_mno4.Size = New System.Drawing.Size(100, 20)
+        Me.maininc_chi_edu_high_school_mno4.TabIndex = 5
+        Me.maininc_chi_edu_high_school_mno4.ValueMember = "school_name"
+        '
+        'maininc_chi_edu_mid_school_mno4
+        '
+        Me.maininc_chi_edu_mid_school_mno4.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_4BindingSource, "mid_school_mno", True))
+        Me.maininc_chi_edu_mid_school_mno4.DataSource = Me.Schoolmstmi31BindingSource
+        Me.maininc_chi_edu_mid_school_mno4.DisplayMember = "school_name"
+        Me.maininc_chi_edu_mid_school_mno4.FormattingEnabled = True
+        Me.maininc_chi_edu_mid_school_mno4.Location = New System.Drawing.Point(290, 19)
+        Me.maininc_chi_edu_mid_school_mno4.Name = "maininc_chi_edu_mid_school_mno4"
+        Me.maininc_chi_edu_mid_school_mno4.Size = New System.Drawing.Size(100, 20)
+        Me.maininc_chi_edu_mid_school_mno4.TabIndex = 6
+        Me.maininc_chi_edu_mid_school_mno4.ValueMember = "school_name"
+        '
+        'maininc_chi_edu_ele_school_mno4
+        '
+        Me.maininc_chi_edu_ele_school_mno4.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_4BindingSource, "ele_school_mno", True))
+        Me.maininc_chi_edu_ele_school_mno4.DataSource = Me.Schoolmstmi32BindingSource
+        Me.maininc_chi_edu_ele_school_mno4.DisplayMember = "school_name"
+        Me.maininc_chi_edu_ele_school_mno4.FormattingEnabled = True
+        Me.maininc_chi_edu_ele_school_mno4.Location = New System.Drawing.Point(180, 19)
+        Me.maininc_chi_edu_ele_school_mno4.Name = "maininc_chi_edu_ele_school_mno4"
+        Me.maininc_chi_edu_ele_school_mno4.Size = New System.Drawing.Size(100, 20)
+        Me.maininc_chi_edu_ele_school_mno4.TabIndex = 7
+        Me.maininc_chi_edu_ele_school_mno4.ValueMember = "school_name"
+        '
+        'maininc_chi_edu_kind_school_mno4
+        '
+        Me.maininc_chi_edu_kind_school_mno4.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_4BindingSource, "kind_school_mno", True))
+        Me.maininc_chi_edu_kind_school_mno4.DataSource = Me.Schoolmstmi33BindingSource
+        Me.maininc_chi_edu_kind_school_mno4.DisplayMember = "school_name"
+        Me.maininc_chi_edu_kind_school_mno4.FormattingEnabled = True
+        Me.maininc_chi_edu_kind_school_mno4.Location = New System.Drawing.Point(70, 19)
+        Me.maininc_chi_edu_kind_school_mno4.Name = "maininc_chi_edu_kind_school_mno4"
+        Me.maininc_chi_edu_kind_school_mno4.Size = New System.Drawing.Size(100, 20)
+        Me.maininc_chi_edu_kind_school_mno4.TabIndex = 8
+        Me.maininc_chi_edu_kind_school_mno4.ValueMember = "school_name"
+        '
+        'maininc_chi_edu_school_type_label4
+        '
+        Me.maininc_chi_edu_school_type_label4.AutoSize = True
+        Me.maininc_chi_edu_school_type_label4.Location = New System.Drawing.Point(5, 24)
+        Me.maininc_chi_edu_school_type_label4.Name = "maininc_chi_edu_school_type_label4"
+        Me.maininc_chi_edu_school_type_label4.Size = New System.Drawing.Size(60, 12)
+        Me.maininc_chi_edu_school_type_label4.TabIndex = 9
+        Me.maininc_chi_edu_school_type_label4.Text = "学校種別"
+        '
+        'maininc_chi_edu_college_label4
+        '
+        Me.maininc_chi_edu_college_label4.AutoSize = True
+        Me.maininc_chi_edu_college_label4.Location = New System.Drawing.Point(510, 3)
+        Me.maininc_chi_edu_college_label4.Name = "maininc_chi_edu_college_label4"
+        Me.maininc_chi_edu_college_label4.Size = New System.Drawing.Size(100, 12)
+        Me.maininc_chi_edu_college_label4.TabIndex = 10
+        Me.maininc_chi_edu_college_label4.Text = "大学"
+        '
+        'maininc_chi_edu_high_school_label4
+        '
+        Me.maininc_chi_edu_high_school_label4.AutoSize = True
+        Me.maininc_chi_edu_high_school_label4.Location = New System.Drawing.Point(400, 3)
+        Me.maininc_chi_edu_high_school_label4.Name = "maininc_chi_edu_high_school_label4"
+        Me.maininc_chi_edu_high_school_label4.Size = New System.Drawing.Size(100, 12)
+        Me.maininc_chi_edu_high_school_label4.TabIndex = 11
+        Me.maininc_chi_edu_high_school_label4.Text = "高校"
+        '
+        'maininc_chi_edu_mid_school_label4
+        '
+        Me.maininc_chi_edu_mid_school_label4.AutoSize = True
+        Me.maininc_chi_edu_mid_school_label4.Location = New System.Drawing.Point(290, 3)
+        Me.maininc_chi_edu_mid_school_label4.Name = "maininc_chi_edu_mid_school_label4"
+        Me.maininc_chi_edu_mid_school_label4.Size = New System.Drawing.Size(100, 12)
+        Me.maininc_chi_edu_mid_school_label4.TabIndex = 12
+        Me.maininc_chi_edu_mid_school_label4.Text = "中学校"
+        '
+        'maininc_chi_edu_ele_school_label4
+        '
+        Me.maininc_chi_edu_ele_school_label4.AutoSize = True
+        Me.maininc_chi_edu_ele_school_label4.Location = New System.Drawing.Point(180, 3)
+        Me.maininc_chi_edu_ele_school_label4.Name = "maininc_chi_edu_ele_school_label4"
+        Me.maininc_chi_edu_ele_school_label4.Size = New System.Drawing.Size(100, 12)
+        Me.maininc_chi_edu_ele_school_label4.TabIndex = 13
+        Me.maininc_chi_edu_ele_school_label4.Text = "小学校"
+        '
+        'maininc_chi_edu_kind_school_label4
+        '
+        Me.maininc_chi_edu_kind_school_label4.AutoSize = True
+        Me.maininc_chi_edu_kind_school_label4.Location = New System.Drawing.Point(70, 3)
+        Me.maininc_chi_edu_kind_school_label4.Name = "maininc_chi_edu_kind_school_label4"
+        Me.maininc_chi_edu_kind_school_label4.Size = New System.Drawing.Size(100, 12)
+        Me.maininc_chi_edu_kind_school_label4.TabIndex = 14
+        Me.maininc_chi_edu_kind_school_label4.Text = "幼稚園"
+        '
+        'maininc_chi_edu_all_val_panel4
+        '
+        Me.maininc_chi_edu_all_val_panel4.Controls.Add(Me.maininc_chi_edu_all_vals_label4)
+        Me.maininc_chi_edu_all_val_panel4.Controls.Add(Me.maininc_chi_edu_all_val_label4)
+        Me.maininc_chi_edu_all_val_panel4.Controls.Add(Me.maininc_chi_edu_all_upval_label4)
+        Me.maininc_chi_edu_all_val_panel4.Location = New System.Drawing.Point(851, 74)
+        Me.maininc_chi_edu_all_val_panel4.Name = "maininc_chi_edu_all_val_panel4"
+        Me.maininc_chi_edu_all_val_panel4.Size = New System.Drawing.Size(91, 46)
+        Me.maininc_chi_edu_all_val_panel4.TabIndex = 11
+        '
+        'maininc_chi_edu_all_vals_label4
+        '
+        Me.maininc_chi_edu_all_vals_label4.AutoSize = True
+        Me.maininc_chi_edu_all_vals_label4.Location = New System.Drawing.Point(3, 3)
+        Me.maininc_chi_edu_all_vals_label4.Name = "maininc_chi_edu_all_vals_label4"
+        Me.maininc_chi_edu_all_vals_label4.Size = New System.Drawing.Size(60, 12)
+        Me.maininc_chi_edu_all_vals_label4.TabIndex = 0
+        Me.maininc_chi_edu_all_vals_label4.Text = "合計金額"
+        '
+        'maininc_chi_edu_all_val_label4
+        '
+        Me.maininc_chi_edu_all_val_label4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_4BindingSource, "all_val", True))
+        Me.maininc_chi_edu_all_val_label4.Location = New System.Drawing.Point(3, 17)
+        Me.maininc_chi_edu_all_val_label4.Name = "maininc_chi_edu_all_val_label4"
+        Me.maininc_chi_edu_all_val_label4.Size = New System.Drawing.Size(80, 12)
+        Me.maininc_chi_edu_all_val_label4.TabIndex = 1
+        '
+        'maininc_chi_edu_all_upval_label4
+        '
+        Me.maininc_chi_edu_all_upval_label4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_4BindingSource, "upall_val", True))
+        Me.maininc_chi_edu_all_upval_label4.Location = New System.Drawing.Point(3, 30)
+        Me.maininc_chi_edu_all_upval_label4.Name = "maininc_chi_edu_all_upval_label4"
+        Me.maininc_chi_edu_all_upval_label4.Size = New System.Drawing.Size(80, 12)
+        Me.maininc_chi_edu_all_upval_label4.TabIndex = 2
+        '
+        'maininc_chi_edu5
+        '
+        Me.maininc_chi_edu5.Controls.Add(Me.maininc_chi_edu_grade_label5)
+        Me.maininc_chi_edu5.Controls.Add(Me.maininc_chi_edu_year_label5)
+        Me.maininc_chi_edu5.Controls.Add(Me.maininc_chi_edu_year_text5)
+        Me.maininc_chi_edu5.Controls.Add(Me.maininc_chi_edu_status_label5)
+        Me.maininc_chi_edu5.Controls.Add(Me.maininc_chi_edu_status_combo5)
+        Me.maininc_chi_edu5.Controls.Add(Me.maininc_chi_edu_fs_age_label5)
+        Me.maininc_chi_edu5.Controls.Add(Me.maininc_chi_edu_age_label5)
+        Me.maininc_chi_edu5.Controls.Add(Me.maininc_chi_edu_fsno_label5)
+        Me.maininc_chi_edu5.Controls.Add(Me.maininc_chi_edu_fsno_text5)
+        Me.maininc_chi_edu5.Controls.Add(Me.maininc_chi_edu_school_val_panel5)
+        Me.maininc_chi_edu5.Controls.Add(Me.maininc_chi_edu_school_type_panel5)
+        Me.maininc_chi_edu5.Controls.Add(Me.maininc_chi_edu_all_val_panel5)
+        Me.maininc_chi_edu5.Dock = System.Windows.Forms.DockStyle.Top
+        Me.maininc_chi_edu5.Location = New System.Drawing.Point(6, 550)
+        Me.maininc_chi_edu5.Name = "maininc_chi_edu5"
+        Me.maininc_chi_edu5.Size = New System.Drawing.Size(951, 124)
+        Me.maininc_chi_edu5.TabIndex = 6
+        '
+        'maininc_chi_edu_grade_label5
+        '
+        Me.maininc_chi_edu_grade_label5.AutoSize = True
+        Me.maininc_chi_edu_grade_label5.Location = New System.Drawing.Point(413, 8)
+        Me.maininc_chi_edu_grade_label5.Name = "maininc_chi_edu_grade_label5"
+        Me.maininc_chi_edu_grade_label5.Size = New System.Drawing.Size(30, 12)
+        Me.maininc_chi_edu_grade_label5.TabIndex = 0
+        Me.maininc_chi_edu_grade_label5.Text = "年生"
+        '
+        'maininc_chi_edu_year_label5
+        '
+        Me.maininc_chi_edu_year_label5.AutoSize = True
+        Me.maininc_chi_edu_year_label5.Location = New System.Drawing.Point(351, 8)
+        Me.maininc_chi_edu_year_label5.Name = "maininc_chi_edu_year_label5"
+        Me.maininc_chi_edu_year_label5.Size = New System.Drawing.Size(30, 12)
+        Me.maininc_chi_edu_year_label5.TabIndex = 1
+        Me.maininc_chi_edu_year_label5.Text = "学年"
+        '
+        'maininc_chi_edu_year_text5
+        '
+        Me.maininc_chi_edu_year_text5.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_5BindingSource, "sch_status_grade", True))
+        Me.maininc_chi_edu_year_text5.Location = New System.Drawing.Point(387, 8)
+        Me.maininc_chi_edu_year_text5.Name = "maininc_chi_edu_year_text5"
+        Me.maininc_chi_edu_year_text5.Size = New System.Drawing.Size(20, 12)
+        Me.maininc_chi_edu_year_text5.TabIndex = 2
+        '
+        'maininc_chi_edu_status_label5
+        '
+        Me.maininc_chi_edu_status_label5.AutoSize = True
+        Me.maininc_chi_edu_status_label5.Location = New System.Drawing.Point(229, 8)
+        Me.maininc_chi_edu_status_label5.Name = "maininc_chi_edu_status_label5"
+        Me.maininc_chi_edu_status_label5.Size = New System.Drawing.Size(50, 12)
+        Me.maininc_chi_edu_status_label5.TabIndex = 3
+        Me.maininc_chi_edu_status_label5.Text = "就学状況"
+        '
+        'maininc_chi_edu_status_combo5
+        '
+        Me.maininc_chi_edu_status_combo5.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_5BindingSource, "sch_status_mno", True))
+        Me.maininc_chi_edu_status_combo5.Location = New System.Drawing.Point(285, 8)
+        Me.maininc_chi_edu_status_combo5.Name = "maininc_chi_edu_status_combo5"
+        Me.maininc_chi_edu_status_combo5.Size = New System.Drawing.Size(60, 12)
+        Me.maininc_chi_edu_status_combo5.TabIndex = 4
+        '
+        'maininc_chi_edu_fs_age_label5
+        '
+        Me.maininc_chi_edu_fs_age_label5.AutoSize = True
+        Me.maininc_chi_edu_fs_age_label5.Location = New System.Drawing.Point(183, 8)
+        Me.maininc_chi_edu_fs_age_label5.Name = "maininc_chi_edu_fs_age_label5"
+        Me.maininc_chi_edu_fs_age_label5.Size = New System.Drawing.Size(40, 12)
+        Me.maininc_chi_edu_fs_age_label5.TabIndex = 5
+        '
+        'maininc_chi_edu_age_label5
+        '
+        Me.maininc_chi_edu_age_label5.AutoSize = True
+        Me.maininc_chi_edu_age_label5.Location = New System.Drawing.Point(147, 8)
+        Me.maininc_chi_edu_age_label5.Name = "maininc_chi_edu_age_label5"
+        Me.maininc_chi_edu_age_label5.Size = New System.Drawing.Size(30, 12)
+        Me.maininc_chi_edu_age_label5.TabIndex = 6
+        Me.maininc_chi_edu_age_label5.Text = "年齢"
+        '
+        'maininc_chi_edu_fsno_label5
+        '
+        Me.maininc_chi_edu_fsno_label5.AutoSize = True
+        Me.maininc_chi_edu_fsno_label5.Location = New System.Drawing.Point(5, 8)
+        Me.maininc_chi_edu_fsno_label5.Name = "maininc_chi_edu_fsno_label5"
+        Me.maininc_chi_edu_fsno_label5.Size = New System.Drawing.Size(40, 12)
+        Me.maininc_chi_edu_fsno_label5.TabIndex = 7
+        Me.maininc_chi_edu_fsno_label5.Text = "お子様"
+        '
+        'maininc_chi_edu_fsno_text5
+        '
+        Me.maininc_chi_edu_fsno_text5.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_5BindingSource, "child_edu_fs_no", True))
+        Me.maininc_chi_edu_fsno_text5.Location = New System.Drawing.Point(51, 8)
+        Me.maininc_chi_edu_fsno_text5.Name = "maininc_chi_edu_fsno_text5"
+        Me.maininc_chi_edu_fsno_text5.Size = New System.Drawing.Size(90, 12)
+        Me.maininc_chi_edu_fsno_text5.TabIndex = 8
+        '
+        'maininc_chi_edu_school_val_panel5
+        '
+        Me.maininc_chi_edu_school_val_panel5.Controls.Add(Me.maininc_chi_edu_kind_school_val5)
+        Me.maininc_chi_edu_school_val_panel5.Controls.Add(Me.maininc_chi_edu_colleges_val_label5)
+        Me.maininc_chi_edu_school_val_panel5.Controls.Add(Me.maininc_chi_edu_college_val_det_btn5)
+        Me.maininc_chi_edu_school_val_panel5.Controls.Add(Me.maininc_chi_edu_college_val_label5)
+        Me.maininc_chi_edu_school_val_panel5.Controls.Add(Me.maininc_chi_edu_high_val_det_btn5)
+        Me.maininc_chi_edu_school_val_panel5.Controls.Add(Me.maininc_chi_edu_high_val_label5)
+        Me.maininc_chi_edu_school_val_panel5.Controls.Add(Me.maininc_chi_edu_mid_val_det_btn5)
+        Me.maininc_chi_edu_school_val_panel5.Controls.Add(Me.maininc_chi_edu_mid_val_label5)
+        Me.maininc_chi_edu_school_val_panel5.Controls.Add(Me.maininc_chi_edu_ele_val_det_btn5)
+        Me.maininc_chi_edu_school_val_panel5.Controls.Add(Me.maininc_chi_edu_ele_val_label5)
+        Me.maininc_chi_edu_school_val_panel5.Controls.Add(Me.maininc_chi_edu_kind_val_det_btn5)
+        Me.maininc_chi_edu_school_val_panel5.Controls.Add(Me.maininc_chi_edu_kind_val_label5)
+        Me.maininc_chi_edu_school_val_panel5.Controls.Add(Me.maininc_chi_edu_school_val_label5)
+        Me.maininc_chi_edu_school_val_panel5.Controls.Add(Me.maininc_chi_edu_ele_school_val5)
+        Me.maininc_chi_edu_school_val_panel5.Controls.Add(Me.maininc_chi_edu_mid_school_val5)
+        Me.maininc_chi_edu_school_val_panel5.Controls.Add(Me.maininc_chi_edu_high_school_val5)
+        Me.maininc_chi_edu_school_val_panel5.Controls.Add(Me.maininc_chi_edu_college_school_val5)
+        Me.maininc_chi_edu_school_val_panel5.Controls.Add(Me.maininc_chi_edu_school_test_val_btn5)
+        Me.maininc_chi_edu_school_val_panel5.Location = New System.Drawing.Point(3, 74)
+        Me.maininc_chi_edu_school_val_panel5.Name = "maininc_chi_edu_school_val_panel5"
+        Me.maininc_chi_edu_school_val_panel5.Size = New System.Drawing.Size(845, 46)
+        Me.maininc_chi_edu_school_val_panel5.TabIndex = 9
+        '
+        'maininc_chi_edu_kind_school_val5
+        '
+        Me.maininc_chi_edu_kind_school_val5.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_5BindingSource, "kind_school_val", True))
+        Me.maininc_chi_edu_kind_school_val5.Location = New System.Drawing.Point(70, 19)
+        Me.maininc_chi_edu_kind_school_val5.Name = "maininc_chi_edu_kind_school_val5"
+        Me.maininc_chi_edu_kind_school_val5.Size = New System.Drawing.Size(58, 19)
+        Me.maininc_chi_edu_kind_school_val5.TabIndex = 0
+        '
+        'maininc_chi_edu_colleges_val_label5
+        '
+        Me.maininc_chi_edu_colleges_val_label5.AutoSize = True
+        Me.maininc_chi_edu_colleges_val_label5.Location = New System.Drawing.Point(620, 3)
+        Me.maininc_chi_edu_colleges_val_label5.Name = "maininc_chi_edu_colleges_val_label5"
+        Me.maininc_chi_edu_colleges_val_label5.Size = New System.Drawing.Size(100, 12)
+        Me.maininc_chi_edu_colleges_val_label5.TabIndex = 1
+        Me.maininc_chi_edu_colleges_val_label5.Text = "大学等"
+        '
+        'maininc_chi_edu_college_val_det_btn5
+        '
+        Me.maininc_chi_edu_college_val_det_btn5.Location = New System.Drawing.Point(570, 18)
+        Me.maininc_chi_edu_college_val_det_btn5.Name = "maininc_chi_edu_college_val_det_btn5"
+        Me.maininc_chi_edu_college_val_det_btn5.Size = New System.Drawing.Size(40, 21)
+        Me.maininc_chi_edu_college_val_det_btn5.TabIndex = 2
+        Me.maininc_chi_edu_college_val_det_btn5.Text = "詳細"
+        Me.maininc_chi_edu_college_val_det_btn5.UseVisualStyleBackColor = True
+        '
+        'maininc_chi_edu_college_val_label5
+        '
+        Me.maininc_chi_edu_college_val_label5.AutoSize = True
+        Me.maininc_chi_edu_college_val_label5.Location = New System.Drawing.Point(510, 3)
+        Me.maininc_chi_edu_college_val_label5.Name = "maininc_chi_edu_college_val_label5"
+        Me.maininc_chi_edu_college_val_label5.Size = New System.Drawing.Size(100, 12)
+        Me.maininc_chi_edu_college_val_label5.TabIndex = 3
+        Me.maininc_chi_edu_college_val_label5.Text = "大学"
+        '
+        'maininc_chi_edu_high_val_det_btn5
+        '
+        Me.maininc_chi_edu_high_val_det_btn5.Location = New System.Drawing.Point(460, 18)
+        Me.maininc_chi_edu_high_val_det_btn5.Name = "maininc_chi_edu_high_val_det_btn5"
+        Me.maininc_chi_edu_high_val_det_btn5.Size = New System.Drawing.Size(40, 21)
+        Me.maininc_chi_edu_high_val_det_btn5.TabIndex = 4
+        Me.maininc_chi_edu_high_val_det_btn5.Text = "詳細"
+        Me.maininc_chi_edu_high_val_det_btn5.UseVisualStyleBackColor = True
+        '
+        'maininc_chi_edu_high_val_label5
+        '
+        Me.maininc_chi_edu_high_val_label5.AutoSize = True
+        Me.maininc_chi_edu_high_val_label5.Location = New System.Drawing.Point(400, 3)
+        Me.maininc_chi_edu_high_val_label5.Name = "maininc_chi_edu_high_val_label5"
+        Me.maininc_chi_edu_high_val_label5.Size = New System.Drawing.Size(100, 12)
+        Me.maininc_chi_edu_high_val_label5.TabIndex = 5
+        Me.maininc_chi_edu_high_val_label5.Text = "高校"
+        '
+        'maininc_chi_edu_mid_val_det_btn5
+        '
+        Me.maininc_chi_edu_mid_val_det_btn5.Location = New System.Drawing.Point(350, 18)
+        Me.maininc_chi_edu_mid_val_det_btn5.Name = "maininc_chi_edu_mid_val_det_btn5"
+        Me.maininc_chi_edu_mid_val_det_btn5.Size = New System.Drawing.Size(40, 21)
+        Me.maininc_chi_edu_mid_val_det_btn5.TabIndex = 6
+        Me.maininc_chi_edu_mid_val_det_btn5.Text = "詳細"
+        Me.maininc_chi_edu_mid_val_det_btn5.UseVisualStyleBackColor = True
+        '
+        'maininc_chi_edu_mid_val_label5
+        '
+        Me.maininc_chi_edu_mid_val_label5.AutoSize = True
+        Me.maininc_chi_edu_mid_val_label5.Location = New System.Drawing.Point(290, 3)
+        Me.maininc_chi_edu_mid_val_label5.Name = "maininc_chi_edu_mid_val_label5"
+        Me.maininc_chi_edu_mid_val_label5.Size = New System.Drawing.Size(100, 12)
+        Me.maininc_chi_edu_mid_val_label5.TabIndex = 7
+        Me.maininc_chi_edu_mid_val_label5.Text = "中学校"
+        '
+        'maininc_chi_edu_ele_val_det_btn5
+        '
+        Me.maininc_chi_edu_ele_val_det_btn5.Location = New System.Drawing.Point(240, 18)
+        Me.maininc_chi_edu_ele_val_det_btn5.Name = "maininc_chi_edu_ele_val_det_btn5"
+        Me.maininc_chi_edu_ele_val_det_btn5.Size = New System.Drawing.Size(40, 21)
+        Me.maininc_chi_edu_ele_val_det_btn5.TabIndex = 8
+        Me.maininc_chi_edu_ele_val_det_btn5.Text = "詳細"
+        Me.maininc_chi_edu_ele_val_det_btn5.UseVisualStyleBackColor = True
+        '
+        'maininc_chi_edu_ele_val_label5
+        '
+        Me.maininc_chi_edu_ele_val_label5.AutoSize = True
+        Me.maininc_chi_edu_ele_val_label5.Location = New System.Drawing.Point(180, 3)
+        Me.maininc_chi_edu_ele_val_label5.Name = "maininc_chi_edu_ele_val_label5"
+        Me.maininc_chi_edu_ele_val_label5.Size = New System.Drawing.Size(100, 12)
+        Me.maininc_chi_edu_ele_val_label5.TabIndex = 9
+        Me.maininc_chi_edu_ele_val_label5.Text = "小学校"
+        '
+        'maininc_chi_edu_kind_val_det_btn5
+        '
+        Me.maininc_chi_edu_kind_val_det_btn5.Location = New System.Drawing.Point(130, 18)
+        Me.maininc_chi_edu_kind_val_det_btn5.Name = "maininc_chi_edu_kind_val_det_btn5"
+        Me.maininc_chi_edu_kind_val_det_btn5.Size = New System.Drawing.Size(40, 21)
+        Me.maininc_chi_edu_kind_val_det_btn5.TabIndex = 10
+        Me.maininc_chi_edu_kind_val_det_btn5.Text = "詳細"
+        Me.maininc_chi_edu_kind_val_det_btn5.UseVisualStyleBackColor = True
+        '
+        'maininc_chi_edu_kind_val_label5
+        '
+        Me.maininc_chi_edu_kind_val_label5.AutoSize = True
+        Me.maininc_chi_edu_kind_val_label5.Location = New System.Drawing.Point(70, 3)
+        Me.maininc_chi_edu_kind_val_label5.Name = "maininc_chi_edu_kind_val_label5"
+        Me.maininc_chi_edu_kind_val_label5.Size = New System.Drawing.Size(100, 12)
+        Me.maininc_chi_edu_kind_val_label5.TabIndex = 11
+        Me.maininc_chi_edu_kind_val_label5.Text = "幼稚園"
+        '
+        'maininc_chi_edu_school_val_label5
+        '
+        Me.maininc_chi_edu_school_val_label5.AutoSize = True
+        Me.maininc_chi_edu_school_val_label5.Location = New System.Drawing.Point(5, 24)
+        Me.maininc_chi_edu_school_val_label5.Name = "maininc_chi_edu_school_val_label5"
+        Me.maininc_chi_edu_school_val_label5.Size = New System.Drawing.Size(60, 12)
+        Me.maininc_chi_edu_school_val_label5.TabIndex = 12
+        Me.maininc_chi_edu_school_val_label5.Text = "教育費"
+        '
+        'maininc_chi_edu_ele_school_val5
+        '
+        Me.maininc_chi_edu_ele_school_val5.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_5BindingSource, "ele_school_val", True))
+        Me.maininc_chi_edu_ele_school_val5.Location = New System.Drawing.Point(180, 19)
+        Me.maininc_chi_edu_ele_school_val5.Name = "maininc_chi_edu_ele_school_val5"
+        Me.maininc_chi_edu_ele_school_val5.Size = New System.Drawing.Size(58, 19)
+        Me.maininc_chi_edu_ele_school_val5.TabIndex = 13
+        '
+        'maininc_chi_edu_mid_school_val5
+        '
+        Me.maininc_chi_edu_mid_school_val5.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_5BindingSource, "mid_school_val", True))
+        Me.maininc_chi_edu_mid_school_val5.Location = New System.Drawing.Point(290, 19)
+        Me.maininc_chi_edu_mid_school_val5.Name = "maininc_chi_edu_mid_school_val5"
+        Me.maininc_chi_edu_mid_school_val5.Size = New System.Drawing.Size(58, 19)
+        Me.maininc_chi_edu_mid_school_val5.TabIndex = 14
+        '
+        'maininc_chi_edu_high_school_val5
+        '
+        Me.maininc_chi_edu_high_school_val5.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_5BindingSource, "high_school_val", True))
+        Me.maininc_chi_edu_high_school_val5.Location = New System.Drawing.Point(400, 19)
+        Me.maininc_chi_edu_high_school_val5.Name = "maininc_chi_edu_high_school_val5"
+        Me.maininc_chi_edu_high_school_val5.Size = New System.Drawing.Size(58, 19)
+        Me.maininc_chi_edu_high_school_val5.TabIndex = 15
+        '
+        'maininc_chi_edu_college_school_val5
+        '
+        Me.maininc_chi_edu_college_school_val5.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_5BindingSource, "univ_school_val", True))
+        Me.maininc_chi_edu_college_school_val5.Location = New System.Drawing.Point(510, 19)
+        Me.maininc_chi_edu_college_school_val5.Name = "maininc_chi_edu_college_school_val5"
+        Me.maininc_chi_edu_college_school_val5.Size = New System.Drawing.Size(58, 19)
+        Me.maininc_chi_edu_college_school_val5.TabIndex = 16
+        '
+        'maininc_chi_edu_school_test_val_btn5
+        '
+        Me.maininc_chi_edu_school_test_val_btn5.Location = New System.Drawing.Point(620, 17)
+        Me.maininc_chi_edu_school_test_val_btn5.Name = "maininc_chi_edu_school_test_val_btn5"
+        Me.maininc_chi_edu_school_test_val_btn5.Size = New System.Drawing.Size(100, 23)
+        Me.maininc_chi_edu_school_test_val_btn5.TabIndex = 17
+        Me.maininc_chi_edu_school_test_val_btn5.Text = "教育費参考資料"
+        Me.maininc_chi_edu_school_test_val_btn5.UseVisualStyleBackColor = True
+        '
+        'maininc_chi_edu_school_type_panel5
+        '
+        Me.maininc_chi_edu_school_type_panel5.Controls.Add(Me.maininc_chi_edu_area_mno5)
+        Me.maininc_chi_edu_school_type_panel5.Controls.Add(Me.maininc_chi_edu_area_label5)
+        Me.maininc_chi_edu_school_type_panel5.Controls.Add(Me.maininc_chi_edu_study_mno5)
+        Me.maininc_chi_edu_school_type_panel5.Controls.Add(Me.maininc_chi_edu_colleges_label5)
+        Me.maininc_chi_edu_school_type_panel5.Controls.Add(Me.maininc_chi_edu_college_mno5)
+        Me.maininc_chi_edu_school_type_panel5.Controls.Add(Me.maininc_chi_edu_high_school_mno5)
+        Me.maininc_chi_edu_school_type_panel5.Controls.Add(Me.maininc_chi_edu_mid_school_mno5)
+        Me.maininc_chi_edu_school_type_panel5.Controls.Add(Me.maininc_chi_edu_ele_school_mno5)
+        Me.maininc_chi_edu_school_type_panel5.Controls.Add(Me.maininc_chi_edu_kind_school_mno5)
+        Me.maininc_chi_edu_school_type_panel5.Controls.Add(Me.maininc_chi_edu_school_type_label5)
+        Me.maininc_chi_edu_school_type_panel5.Controls.Add(Me.maininc_chi_edu_college_label5)
+        Me.maininc_chi_edu_school_type_panel5.Controls.Add(Me.maininc_chi_edu_high_school_label5)
+        Me.maininc_chi_edu_school_type_panel5.Controls.Add(Me.maininc_chi_edu_mid_school_label5)
+        Me.maininc_chi_edu_school_type_panel5.Controls.Add(Me.maininc_chi_edu_ele_school_label5)
+        Me.maininc_chi_edu_school_type_panel5.Controls.Add(Me.maininc_chi_edu_kind_school_label5)
+        Me.maininc_chi_edu_school_type_panel5.Location = New System.Drawing.Point(3, 26)
+        Me.maininc_chi_edu_school_type_panel5.Name = "maininc_chi_edu_school_type_panel5"
+        Me.maininc_chi_edu_school_type_panel5.Size = New System.Drawing.Size(941, 46)
+        Me.maininc_chi_edu_school_type_panel5.TabIndex = 10
+        '
+        'maininc_chi_edu_area_mno5
+        '
+        Me.maininc_chi_edu_area_mno5.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_5BindingSource, "area_mno", True))
+        Me.maininc_chi_edu_area_mno5.DataSource = Me.Areamst43BindingSource
+        Me.maininc_chi_edu_area_mno5.DisplayMember = "area_name"
+        Me.maininc_chi_edu_area_mno5.FormattingEnabled = True
+        Me.maininc_chi_edu_area_mno5.Location = New System.Drawing.Point(730, 19)
+        Me.maininc_chi_edu_area_mno5.Name = "maininc_chi_edu_area_mno5"
+        Me.maininc_chi_edu_area_mno5.Size = New System.Drawing.Size(100, 20)
+        Me.maininc_chi_edu_area_mno5.TabIndex = 0
+        Me.maininc_chi_edu_area_mno5.ValueMember = "area_name"
+        '
+        'maininc_chi_edu_area_label5
+        '
+        Me.maininc_chi_edu_area_label5.AutoSize = True
+        Me.maininc_chi_edu_area_label5.Location = New System.Drawing.Point(730, 3)
+        Me.maininc_chi_edu_area_label5.Name = "maininc_chi_edu_area_label5"
+        Me.maininc_chi_edu_area_label5.Size = New System.Drawing.Size(100, 12)
+        Me.maininc_chi_edu_area_label5.TabIndex = 1
+        Me.maininc_chi_edu_area_label5.Text = "住まい"
+        '
+        'maininc_chi_edu_study_mno5
+        '
+        Me.maininc_chi_edu_study_mno5.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_5BindingSource, "study_mno", True))
+        Me.maininc_chi_edu_study_mno5.DataSource = Me.Studymst43BindingSource
+        Me.maininc_chi_edu_study_mno5.DisplayMember = "study_name"
+        Me.maininc_chi_edu_study_mno5.FormattingEnabled = True
+        Me.maininc_chi_edu_study_mno5.Location = New System.Drawing.Point(620, 19)
+        Me.maininc_chi_edu_study_mno5.Name = "maininc_chi_edu_study_mno5"
+        Me.maininc_chi_edu_study_mno5.Size = New System.Drawing.Size(100, 20)
+        Me.maininc_chi_edu_study_mno5.TabIndex = 2
+        Me.maininc_chi_edu_study_mno5.ValueMember = "study_name"
+        '
+        'maininc_chi_edu_colleges_label5
+        '
+        Me.maininc_chi_edu_colleges_label5.AutoSize = True
+        Me.maininc_chi_edu_colleges_label5.Location = New System.Drawing.Point(620, 3)
+        Me.maininc_chi_edu_colleges_label5.Name = "maininc_chi_edu_colleges_label5"
+        Me.maininc_chi_edu_colleges_label5.Size = New System.Drawing.Size(100, 12)
+        Me.maininc_chi_edu_colleges_label5.TabIndex = 3
+        Me.maininc_chi_edu_colleges_label5.Text = "学部"
+        '
+        'maininc_chi_edu_college_mno5
+        '
+        Me.maininc_chi_edu_college_mno5.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_5BindingSource, "collenge_mno", True))
+        Me.maininc_chi_edu_college_mno5.DataSource = Me.Collengemst43BindingSource
+        Me.maininc_chi_edu_college_mno5.DisplayMember = "collenge_name"
+        Me.maininc_chi_edu_college_mno5.FormattingEnabled = True
+        Me.maininc_chi_edu_college_mno5.Location = New System.Drawing.Point(510, 19)
+        Me.maininc_chi_edu_college_mno5.Name = "maininc_chi_edu_college_mno5"
+        Me.maininc_chi_edu_college_mno5.Size = New System.Drawing.Size(100, 20)
+        Me.maininc_chi_edu_college_mno5.TabIndex = 4
+        Me.maininc_chi_edu_college_mno5.ValueMember = "collenge_name"
+        '
+        'maininc_chi_edu_high_school_mno5
+        '
+        Me.maininc_chi_edu_high_school_mno5.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_5BindingSource, "high_school_mno", True))
+        Me.maininc_chi_edu_high_school_mno5.DataSource = Me.Schoolmstmi4BindingSource
+        Me.maininc_chi_edu_high_school_mno5.DisplayMember = "school_name"
+        Me.maininc_chi_edu_high_school_mno5.FormattingEnabled = True
+        Me.maininc_chi_edu_high_school_mno5.Location = New System.Drawing.Point(400, 19)
+        Me.maininc_chi_edu_high_school_mno5.Name = "maininc_chi_edu_high_school_mno5"
+        Me.maininc_chi_edu_high_school_mno5.Size = New System.Drawing.Size(100, 20)
+        Me.maininc_chi_edu_high_school_mno5.TabIndex = 5
+        Me.maininc_chi_edu_high_school_mno5.ValueMember = "school_name"
+        '
+        'maininc_chi_edu_mid_school_mno5
+        '
+        Me.maininc_chi_edu_mid_school_mno5.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_5BindingSource, "mid_school_mno", True))
+        Me.maininc_chi_edu_mid_school_mno5.DataSource = Me.Schoolmstmi41BindingSource
+        Me.maininc_chi_edu_mid_school_mno5.DisplayMember = "school_name"
+        Me.maininc_chi_edu_mid_school_mno5.FormattingEnabled = True
+        Me.maininc_chi_edu_mid_school_mno5.Location = New System.Drawing.Point(290, 19)
+        Me.maininc_chi_edu_mid_school_mno5.Name = "maininc_chi_edu_mid_school_mno5"
+        Me.maininc_chi_edu_mid_school_mno5.Size = New System.Drawing.Size(100, 20)
+        Me.maininc_chi_edu_mid_school_mno5.TabIndex = 6
+        Me.maininc_chi_edu_mid_school_mno5.ValueMember = "school_name"
+        '
+        'maininc_chi_edu_ele_school_mno5
+        '
+        Me.maininc_chi_edu_ele_school_mno5.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_5BindingSource, "ele_school_mno", True))
+        Me.maininc_chi_edu_ele_school_mno5.DataSource = Me.Schoolmstmi42BindingSource
+        Me.maininc_chi_edu_ele_school_mno5.DisplayMember = "school_name"
+        Me.maininc_chi_edu_ele_school_mno5.FormattingEnabled = True
+        Me.maininc_chi_edu_ele_school_mno5.Location = New System.Drawing.Point(180, 19)
+        Me.maininc_chi_edu_ele_school_mno5.Name = "maininc_chi_edu_ele_school_mno5"
+        Me.maininc_chi_edu_ele_school_mno5.Size = New System.Drawing.Size(100, 20)
+        Me.maininc_chi_edu_ele_school_mno5.TabIndex = 7
+        Me.maininc_chi_edu_ele_school_mno5.ValueMember = "school_name"
+        '
+        'maininc_chi_edu_kind_school_mno5
+        '
+        Me.maininc_chi_edu_kind_school_mno5.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_5BindingSource, "kind_school_mno", True))
+        Me.maininc_chi_edu_kind_school_mno5.DataSource = Me.Schoolmstmi43BindingSource
+        Me.maininc_chi_edu_kind_school_mno5.DisplayMember = "school_name"
+        Me.maininc_chi_edu_kind_school_mno5.FormattingEnabled = True
+        Me.maininc_chi_edu_kind_school_mno5.Location = New System.Drawing.Point(70, 19)
+        Me.maininc_chi_edu_kind_school_mno5.Name = "maininc_chi_edu_kind_school_mno5"
+        Me.maininc_chi_edu_kind_school_mno5.Size = New System.Drawing.Size(100, 20)
+        Me.maininc_chi_edu_kind_school_mno5.TabIndex = 8
+        Me.maininc_chi_edu_kind_school_mno5.ValueMember = "school_name"
+        '
+        'maininc_chi_edu_school_type_label5
+        '
+        Me.maininc_chi_edu_school_type_label5.AutoSize = True
+        Me.maininc_chi_edu_school_type_label5.Location = New System.Drawing.Point(5, 24)
+        Me.maininc_chi_edu_school_type_label5.Name = "maininc_chi_edu_school_type_label5"
+        Me.maininc_chi_edu_school_type_label5.Size = New System.Drawing.Size(60, 12)
+        Me.maininc_chi_edu_school_type_label5.TabIndex = 9
+        Me.maininc_chi_edu_school_type_label5.Text = "学校種別"
+        '
+        'maininc_chi_edu_college_label5
+        '
+        Me.maininc_chi_edu_college_label5.AutoSize = True
+        Me.maininc_chi_edu_college_label5.Location = New System.Drawing.Point(510, 3)
+        Me.maininc_chi_edu_college_label5.Name = "maininc_chi_edu_college_label5"
+        Me.maininc_chi_edu_college_label5.Size = New System.Drawing.Size(100, 12)
+        Me.maininc_chi_edu_college_label5.TabIndex = 10
+        Me.maininc_chi_edu_college_label5.Text = "大学"
+        '
+        'maininc_chi_edu_high_school_label5
+        '
+        Me.maininc_chi_edu_high_school_label5.AutoSize = True
+        Me.maininc_chi_edu_high_school_label5.Location = New System.Drawing.Point(400, 3)
+        Me.maininc_chi_edu_high_school_label5.Name = "maininc_chi_edu_high_school_label5"
+        Me.maininc_chi_edu_high_school_label5.Size = New System.Drawing.Size(100, 12)
+        Me.maininc_chi_edu_high_school_label5.TabIndex = 11
+        Me.maininc_chi_edu_high_school_label5.Text = "高校"
+        '
+        'maininc_chi_edu_mid_school_label5
+        '
+        Me.maininc_chi_edu_mid_school_label5.AutoSize = True
+        Me.maininc_chi_edu_mid_school_label5.Location = New System.Drawing.Point(290, 3)
+        Me.maininc_chi_edu_mid_school_label5.Name = "maininc_chi_edu_mid_school_label5"
+        Me.maininc_chi_edu_mid_school_label5.Size = New System.Drawing.Size(100, 12)
+        Me.maininc_chi_edu_mid_school_label5.TabIndex = 12
+        Me.maininc_chi_edu_mid_school_label5.Text = "中学校"
+        '
+        'maininc_chi_edu_ele_school_label5
+        '
+        Me.maininc_chi_edu_ele_school_label5.AutoSize = True
+        Me.maininc_chi_edu_ele_school_label5.Location = New System.Drawing.Point(180, 3)
+        Me.maininc_chi_edu_ele_school_label5.Name = "maininc_chi_edu_ele_school_label5"
+        Me.maininc_chi_edu_ele_school_label5.Size = New System.Drawing.Size(100, 12)
+        Me.maininc_chi_edu_ele_school_label5.TabIndex = 13
+        Me.maininc_chi_edu_ele_school_label5.Text = "小学校"
+        '
+        'maininc_chi_edu_kind_school_label5
+        '
+        Me.maininc_chi_edu_kind_school_label5.AutoSize = True
+        Me.maininc_chi_edu_kind_school_label5.Location = New System.Drawing.Point(70, 3)
+        Me.maininc_chi_edu_kind_school_label5.Name = "maininc_chi_edu_kind_school_label5"
+        Me.maininc_chi_edu_kind_school_label5.Size = New System.Drawing.Size(100, 12)
+        Me.maininc_chi_edu_kind_school_label5.TabIndex = 14
+        Me.maininc_chi_edu_kind_school_label5.Text = "幼稚園"
+        '
+        'maininc_chi_edu_all_val_panel5
+        '
+        Me.maininc_chi_edu_all_val_panel5.Controls.Add(Me.maininc_chi_edu_all_vals_label5)
+        Me.maininc_chi_edu_all_val_panel5.Controls.Add(Me.maininc_chi_edu_all_val_label5)
+        Me.maininc_chi_edu_all_val_panel5.Controls.Add(Me.maininc_chi_edu_all_upval_label5)
+        Me.maininc_chi_edu_all_val_panel5.Location = New System.Drawing.Point(851, 74)
+        Me.maininc_chi_edu_all_val_panel5.Name = "maininc_chi_edu_all_val_panel5"
+        Me.maininc_chi_edu_all_val_panel5.Size = New System.Drawing.Size(91, 46)
+        Me.maininc_chi_edu_all_val_panel5.TabIndex = 11
+        '
+        'maininc_chi_edu_all_vals_label5
+        '
+        Me.maininc_chi_edu_all_vals_label5.AutoSize = True
+        Me.maininc_chi_edu_all_vals_label5.Location = New System.Drawing.Point(3, 3)
+        Me.maininc_chi_edu_all_vals_label5.Name = "maininc_chi_edu_all_vals_label5"
+        Me.maininc_chi_edu_all_vals_label5.Size = New System.Drawing.Size(60, 12)
+        Me.maininc_chi_edu_all_vals_label5.TabIndex = 0
+        Me.maininc_chi_edu_all_vals_label5.Text = "合計金額"
+        '
+        'maininc_chi_edu_all_val_label5
+        '
+        Me.maininc_chi_edu_all_val_label5.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_5BindingSource, "all_val", True))
+        Me.maininc_chi_edu_all_val_label5.Location = New System.Drawing.Point(3, 17)
+        Me.maininc_chi_edu_all_val_label5.Name = "maininc_chi_edu_all_val_label5"
+        Me.maininc_chi_edu_all_val_label5.Size = New System.Drawing.Size(80, 12)
+        Me.maininc_chi_edu_all_val_label5.TabIndex = 1
+        '
+        'maininc_chi_edu_all_upval_label5
+        '
+        Me.maininc_chi_edu_all_upval_label5.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_5BindingSource, "upall_val", True))
+        Me.maininc_chi_edu_all_upval_label5.Location = New System.Drawing.Point(3, 30)
+        Me.maininc_chi_edu_all_upval_label5.Name = "maininc_chi_edu_all_upval_label5"
+        Me.maininc_chi_edu_all_upval_label5.Size = New System.Drawing.Size(80, 12)
+        Me.maininc_chi_edu_all_upval_label5.TabIndex = 2
+        '
+        'maininc_chi_edu6
+        '
+        Me.maininc_chi_edu6.Controls.Add(Me.maininc_chi_edu_grade_label6)
+        Me.maininc_chi_edu6.Controls.Add(Me.maininc_chi_edu_year_label6)
+        Me.maininc_chi_edu6.Controls.Add(Me.maininc_chi_edu_year_text6)
+        Me.maininc_chi_edu6.Controls.Add(Me.maininc_chi_edu_status_label6)
+        Me.maininc_chi_edu6.Controls.Add(Me.maininc_chi_edu_status_combo6)
+        Me.maininc_chi_edu6.Controls.Add(Me.maininc_chi_edu_fs_age_label6)
+        Me.maininc_chi_edu6.Controls.Add(Me.maininc_chi_edu_age_label6)
+        Me.maininc_chi_edu6.Controls.Add(Me.maininc_chi_edu_fsno_label6)
+        Me.maininc_chi_edu6.Controls.Add(Me.maininc_chi_edu_fsno_text6)
+        Me.maininc_chi_edu6.Controls.Add(Me.maininc_chi_edu_school_val_panel6)
+        Me.maininc_chi_edu6.Controls.Add(Me.maininc_chi_edu_school_type_panel6)
+        Me.maininc_chi_edu6.Controls.Add(Me.maininc_chi_edu_all_val_panel6)
+        Me.maininc_chi_edu6.Dock = System.Windows.Forms.DockStyle.Top
+        Me.maininc_chi_edu6.Location = New System.Drawing.Point(6, 678)
+        Me.maininc_chi_edu6.Name = "maininc_chi_edu6"
+        Me.maininc_chi_edu6.Size = New System.Drawing.Size(951, 124)
+        Me.maininc_chi_edu6.TabIndex = 7
+        '
+        'maininc_chi_edu_grade_label6
+        '
+        Me.maininc_chi_edu_grade_label6.AutoSize = True
+        Me.maininc_chi_edu_grade_label6.Location = New System.Drawing.Point(413, 8)
+        Me.maininc_chi_edu_grade_label6.Name = "maininc_chi_edu_grade_label6"
+        Me.maininc_chi_edu_grade_label6.Size = New System.Drawing.Size(30, 12)
+        Me.maininc_chi_edu_grade_label6.TabIndex = 0
+        Me.maininc_chi_edu_grade_label6.Text = "年生"
+        '
+        'maininc_chi_edu_year_label6
+        '
+        Me.maininc_chi_edu_year_label6.AutoSize = True
+        Me.maininc_chi_edu_year_label6.Location = New System.Drawing.Point(351, 8)
+        Me.maininc_chi_edu_year_label6.Name = "maininc_chi_edu_year_label6"
+        Me.maininc_chi_edu_year_label6.Size = New System.Drawing.Size(30, 12)
+        Me.maininc_chi_edu_year_label6.TabIndex = 1
+        Me.maininc_chi_edu_year_label6.Text = "学年"
+        '
+        'maininc_chi_edu_year_text6
+        '
+        Me.maininc_chi_edu_year_text6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_6BindingSource, "sch_status_grade", True))
+        Me.maininc_chi_edu_year_text6.Location = New System.Drawing.Point(387, 8)
+        Me.maininc_chi_edu_year_text6.Name = "maininc_chi_edu_year_text6"
+        Me.maininc_chi_edu_year_text6.Size = New System.Drawing.Size(20, 12)
+        Me.maininc_chi_edu_year_text6.TabIndex = 2
+        '
+        'maininc_chi_edu_status_label6
+        '
+        Me.maininc_chi_edu_status_label6.AutoSize = True
+        Me.maininc_chi_edu_status_label6.Location = New System.Drawing.Point(229, 8)
+        Me.maininc_chi_edu_status_label6.Name = "maininc_chi_edu_status_label6"
+        Me.maininc_chi_edu_status_label6.Size = New System.Drawing.Size(50, 12)
+        Me.maininc_chi_edu_status_label6.TabIndex = 3
+        Me.maininc_chi_edu_status_label6.Text = "就学状況"
+        '
+        'maininc_chi_edu_status_combo6
+        '
+        Me.maininc_chi_edu_status_combo6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_6BindingSource, "sch_status_mno", True))
+        Me.maininc_chi_edu_status_combo6.Location = New System.Drawing.Point(285, 8)
+        Me.maininc_chi_edu_status_combo6.Name = "maininc_chi_edu_status_combo6"
+        Me.maininc_chi_edu_status_combo6.Size = New System.Drawing.Size(60, 12)
+        Me.maininc_chi_edu_status_combo6.TabIndex = 4
+        '
+        'maininc_chi_edu_fs_age_label6
+        '
+        Me.maininc_chi_edu_fs_age_label6.AutoSize = True
+        Me.maininc_chi_edu_fs_age_label6.Location = New System.Drawing.Point(183, 8)
+        Me.maininc_chi_edu_fs_age_label6.Name = "maininc_chi_edu_fs_age_label6"
+        Me.maininc_chi_edu_fs_age_label6.Size = New System.Drawing.Size(40, 12)
+        Me.maininc_chi_edu_fs_age_label6.TabIndex = 5
+        '
+        'maininc_chi_edu_age_label6
+        '
+        Me.maininc_chi_edu_age_label6.AutoSize = True
+        Me.maininc_chi_edu_age_label6.Location = New System.Drawing.Point(147, 8)
+        Me.maininc_chi_edu_age_label6.Name = "maininc_chi_edu_age_label6"
+        Me.maininc_chi_edu_age_label6.Size = New System.Drawing.Size(30, 12)
+        Me.maininc_chi_edu_age_label6.TabIndex = 6
+        Me.maininc_chi_edu_age_label6.Text = "年齢"
+        '
+        'maininc_chi_edu_fsno_label6
+        '
+        Me.maininc_chi_edu_fsno_label6.AutoSize = True
+        Me.maininc_chi_edu_fsno_label6.Location = New System.Drawing.Point(5, 8)
+        Me.maininc_chi_edu_fsno_label6.Name = "maininc_chi_edu_fsno_label6"
+        Me.maininc_chi_edu_fsno_label6.Size = New System.Drawing.Size(40, 12)
+        Me.maininc_chi_edu_fsno_label6.TabIndex = 7
+        Me.maininc_chi_edu_fsno_label6.Text = "お子様"
+        '
+        'maininc_chi_edu_fsno_text6
+        '
+        Me.maininc_chi_edu_fsno_text6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_6BindingSource, "child_edu_fs_no", True))
+        Me.maininc_chi_edu_fsno_text6.Location = New System.Drawing.Point(51, 8)
+        Me.maininc_chi_edu_fsno_text6.Name = "maininc_chi_edu_fsno_text6"
+        Me.maininc_chi_edu_fsno_text6.Size = New System.Drawing.Size(90, 12)
+        Me.maininc_chi_edu_fsno_text6.TabIndex = 8
+        '
+        'maininc_chi_edu_school_val_panel6
+        '
+        Me.maininc_chi_edu_school_val_panel6.Controls.Add(Me.maininc_chi_edu_kind_school_val6)
+        Me.maininc_chi_edu_school_val_panel6.Controls.Add(Me.maininc_chi_edu_colleges_val_label6)
+        Me.maininc_chi_edu_school_val_panel6.Controls.Add(Me.maininc_chi_edu_college_val_det_btn6)
+        Me.maininc_chi_edu_school_val_panel6.Controls.Add(Me.maininc_chi_edu_college_val_label6)
+        Me.maininc_chi_edu_school_val_panel6.Controls.Add(Me.maininc_chi_edu_high_val_det_btn6)
+        Me.maininc_chi_edu_school_val_panel6.Controls.Add(Me.maininc_chi_edu_high_val_label6)
+        Me.maininc_chi_edu_school_val_panel6.Controls.Add(Me.maininc_chi_edu_mid_val_det_btn6)
+        Me.maininc_chi_edu_school_val_panel6.Controls.Add(Me.maininc_chi_edu_mid_val_label6)
+        Me.maininc_chi_edu_school_val_panel6.Controls.Add(Me.maininc_chi_edu_ele_val_det_btn6)
+        Me.maininc_chi_edu_school_val_panel6.Controls.Add(Me.maininc_hi_edu_ele_val_label6)
+        Me.maininc_chi_edu_school_val_panel6.Controls.Add(Me.maininc_chi_edu_kind_val_det_btn6)
+        Me.maininc_chi_edu_school_val_panel6.Controls.Add(Me.maininc_chi_edu_kind_val_label6)
+        Me.maininc_chi_edu_school_val_panel6.Controls.Add(Me.maininc_chi_edu_school_val_label6)
+        Me.maininc_chi_edu_school_val_panel6.Controls.Add(Me.maininc_chi_edu_ele_school_val6)
+        Me.maininc_chi_edu_school_val_panel6.Controls.Add(Me.maininc_chi_edu_mid_school_val6)
+        Me.maininc_chi_edu_school_val_panel6.Controls.Add(Me.maininc_chi_edu_high_school_val6)
+        Me.maininc_chi_edu_school_val_panel6.Controls.Add(Me.maininc_chi_edu_college_school_val6)
+        Me.maininc_chi_edu_school_val_panel6.Controls.Add(Me.maininc_chi_edu_school_test_val_btn6)
+        Me.maininc_chi_edu_school_val_panel6.Location = New System.Drawing.Point(3, 74)
+        Me.maininc_chi_edu_school_val_panel6.Name = "maininc_chi_edu_school_val_panel6"
+        Me.maininc_chi_edu_school_val_panel6.Size = New System.Drawing.Size(845, 46)
+        Me.maininc_chi_edu_school_val_panel6.TabIndex = 9
+        '
+        'maininc_chi_edu_kind_school_val6
+        '
+        Me.maininc_chi_edu_kind_school_val6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_6BindingSource, "kind_school_val", True))
+        Me.maininc_chi_edu_kind_school_val6.Location = New System.Drawing.Point(70, 19)
+        Me.maininc_chi_edu_kind_school_val6.Name = "maininc_chi_edu_kind_school_val6"
+        Me.maininc_chi_edu_kind_school_val6.Size = New System.Drawing.Size(58, 19)
+        Me.maininc_chi_edu_kind_school_val6.TabIndex = 0
+        '
+        'maininc_chi_edu_colleges_val_label6
+        '
+        Me.maininc_chi_edu_colleges_val_label6.AutoSize = True
+        Me.maininc_chi_edu_colleges_val_label6.Location = New System.Drawing.Point(620, 3)
+        Me.maininc_chi_edu_colleges_val_label6.Name = "maininc_chi_edu_colleges_val_label6"
+        Me.maininc_chi_edu_colleges_val_label6.Size = New System.Drawing.Size(100, 12)
+        Me.maininc_chi_edu_colleges_val_label6.TabIndex = 1
+        Me.maininc_chi_edu_colleges_val_label6.Text = "大学等"
+        '
+        'maininc_chi_edu_college_val_det_btn6
+        '
+        Me.maininc_chi_edu_college_val_det_btn6.Location = New System.Drawing.Point(570, 18)
+        Me.maininc_chi_edu_college_val_det_btn6.Name = "maininc_chi_edu_college_val_det_btn6"
+        Me.maininc_chi_edu_college_val_det_btn6.Size = New System.Drawing.Size(40, 21)
+        Me.maininc_chi_edu_college_val_det_btn6.TabIndex = 2
+        Me.maininc_chi_edu_college_val_det_btn6.Text = "詳細"
+        Me.maininc_chi_edu_college_val_det_btn6.UseVisualStyleBackColor = True
+        '
+        'maininc_chi_edu_college_val_label6
+        '
+        Me.maininc_chi_edu_college_val_label6.AutoSize = True
+        Me.maininc_chi_edu_college_val_label6.Location = New System.Drawing.Point(510, 3)
+        Me.maininc_chi_edu_college_val_label6.Name = "maininc_chi_edu_college_val_label6"
+        Me.maininc_chi_edu_college_val_label6.Size = New System.Drawing.Size(100, 12)
+        Me.maininc_chi_edu_college_val_label6.TabIndex = 3
+        Me.maininc_chi_edu_college_val_label6.Text = "大学"
+        '
+        'maininc_chi_edu_high_val_det_btn6
+        '
+        Me.maininc_chi_edu_high_val_det_btn6.Location = New System.Drawing.Point(460, 18)
+        Me.maininc_chi_edu_high_val_det_btn6.Name = "maininc_chi_edu_high_val_det_btn6"
+        Me.maininc_chi_edu_high_val_det_btn6.Size = New System.Drawing.Size(40, 21)
+        Me.maininc_chi_edu_high_val_det_btn6.TabIndex = 4
+        Me.maininc_chi_edu_high_val_det_btn6.Text = "詳細"
+        Me.maininc_chi_edu_high_val_det_btn6.UseVisualStyleBackColor = True
+        '
+        'maininc_chi_edu_high_val_label6
+        '
+        Me.maininc_chi_edu_high_val_label6.AutoSize = True
+        Me.maininc_chi_edu_high_val_label6.Location = New System.Drawing.Point(400, 3)
+        Me.maininc_chi_edu_high_val_label6.Name = "maininc_chi_edu_high_val_label6"
+        Me.maininc_chi_edu_high_val_label6.Size = New System.Drawing.Size(100, 12)
+        Me.maininc_chi_edu_high_val_label6.TabIndex = 5
+        Me.maininc_chi_edu_high_val_label6.Text = "高校"
+        '
+        'maininc_chi_edu_mid_val_det_btn6
+        '
+        Me.maininc_chi_edu_mid_val_det_btn6.Location = New System.Drawing.Point(350, 18)
+        Me.maininc_chi_edu_mid_val_det_btn6.Name = "maininc_chi_edu_mid_val_det_btn6"
+        Me.maininc_chi_edu_mid_val_det_btn6.Size = New System.Drawing.Size(40, 21)
+        Me.maininc_chi_edu_mid_val_det_btn6.TabIndex = 6
+        Me.maininc_chi_edu_mid_val_det_btn6.Text = "詳細"
+        Me.maininc_chi_edu_mid_val_det_btn6.UseVisualStyleBackColor = True
+        '
+        'maininc_chi_edu_mid_val_label6
+        '
+        Me.maininc_chi_edu_mid_val_label6.AutoSize = True
+        Me.maininc_chi_edu_mid_val_label6.Location = New System.Drawing.Point(290, 3)
+        Me.maininc_chi_edu_mid_val_label6.Name = "maininc_chi_edu_mid_val_label6"
+        Me.maininc_chi_edu_mid_val_label6.Size = New System.Drawing.Size(100, 12)
+        Me.maininc_chi_edu_mid_val_label6.TabIndex = 7
+        Me.maininc_chi_edu_mid_val_label6.Text = "中学校"
+        '
+        'maininc_chi_edu_ele_val_det_btn6
+        '
+        Me.maininc_chi_edu_ele_val_det_btn6.Location = New System.Drawing.Point(240, 18)
+        Me.maininc_chi_edu_ele_val_det_btn6.Name = "maininc_chi_edu_ele_val_det_btn6"
+        Me.maininc_chi_edu_ele_val_det_btn6.Size = New System.Drawing.Size(40, 21)
+        Me.maininc_chi_edu_ele_val_det_btn6.TabIndex = 8
+        Me.maininc_chi_edu_ele_val_det_btn6.Text = "詳細"
+        Me.maininc_chi_edu_ele_val_det_btn6.UseVisualStyleBackColor = True
+        '
+        'maininc_hi_edu_ele_val_label6
+        '
+        Me.maininc_hi_edu_ele_val_label6.AutoSize = True
+        Me.maininc_hi_edu_ele_val_label6.Location = New System.Drawing.Point(180, 3)
+        Me.maininc_hi_edu_ele_val_label6.Name = "maininc_hi_edu_ele_val_label6"
+        Me.maininc_hi_edu_ele_val_label6.Size = New System.Drawing.Size(100, 12)
+        Me.maininc_hi_edu_ele_val_label6.TabIndex = 9
+        Me.maininc_hi_edu_ele_val_label6.Text = "小学校"
+        '
+        'maininc_chi_edu_kind_val_det_btn6
+        '
+        Me.maininc_chi_edu_kind_val_det_btn6.Location = New System.Drawing.Point(130, 18)
+        Me.maininc_chi_edu_kind_val_det_btn6.Name = "maininc_chi_edu_kind_val_det_btn6"
+        Me.maininc_chi_edu_kind_val_det_btn6.Size = New System.Drawing.Size(40, 21)
+        Me.maininc_chi_edu_kind_val_det_btn6.TabIndex = 10
+        Me.maininc_chi_edu_kind_val_det_btn6.Text = "詳細"
+        Me.maininc_chi_edu_kind_val_det_btn6.UseVisualStyleBackColor = True
+        '
+        'maininc_chi_edu_kind_val_label6
+        '
+        Me.maininc_chi_edu_kind_val_label6.AutoSize = True
+        Me.maininc_chi_edu_kind_val_label6.Location = New System.Drawing.Point(70, 3)
+        Me.maininc_chi_edu_kind_val_label6.Name = "maininc_chi_edu_kind_val_label6"
+        Me.maininc_chi_edu_kind_val_label6.Size = New System.Drawing.Size(100, 12)
+        Me.maininc_chi_edu_kind_val_label6.TabIndex = 11
+        Me.maininc_chi_edu_kind_val_label6.Text = "幼稚園"
+        '
+        'maininc_chi_edu_school_val_label6
+        '
+        Me.maininc_chi_edu_school_val_label6.AutoSize = True
+        Me.maininc_chi_edu_school_val_label6.Location = New System.Drawing.Point(5, 24)
+        Me.maininc_chi_edu_school_val_label6.Name = "maininc_chi_edu_school_val_label6"
+        Me.maininc_chi_edu_school_val_label6.Size = New System.Drawing.Size(60, 12)
+        Me.maininc_chi_edu_school_val_label6.TabIndex = 12
+        Me.maininc_chi_edu_school_val_label6.Text = "教育費"
+        '
+        'maininc_chi_edu_ele_school_val6
+        '
+        Me.maininc_chi_edu_ele_school_val6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_6BindingSource, "ele_school_val", True))
+        Me.maininc_chi_edu_ele_school_val6.Location = New System.Drawing.Point(180, 19)
+        Me.maininc_chi_edu_ele_school_val6.Name = "maininc_chi_edu_ele_school_val6"
+        Me.maininc_chi_edu_ele_school_val6.Size = New System.Drawing.Size(58, 19)
+        Me.maininc_chi_edu_ele_school_val6.TabIndex = 13
+        '
+        'maininc_chi_edu_mid_school_val6
+        '
+        Me.maininc_chi_edu_mid_school_val6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_6BindingSource, "mid_school_val", True))
+        Me.maininc_chi_edu_mid_school_val6.Location = New System.Drawing.Point(290, 19)
+        Me.maininc_chi_edu_mid_school_val6.Name = "maininc_chi_edu_mid_school_val6"
+        Me.maininc_chi_edu_mid_school_val6.Size = New System.Drawing.Size(58, 19)
+        Me.maininc_chi_edu_mid_school_val6.TabIndex = 14
+        '
+        'maininc_chi_edu_high_school_val6
+        '
+        Me.maininc_chi_edu_high_school_val6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_6BindingSource, "high_school_val", True))
+        Me.maininc_chi_edu_high_school_val6.Location = New System.Drawing.Point(400, 19)
+        Me.maininc_chi_edu_high_school_val6.Name = "maininc_chi_edu_high_school_val6"
+        Me.maininc_chi_edu_high_school_val6.Size = New System.Drawing.Size(58, 19)
+        Me.maininc_chi_edu_high_school_val6.TabIndex = 15
+        '
+        'maininc_chi_edu_college_school_val6
+        '
+        Me.maininc_chi_edu_college_school_val6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_6BindingSource, "univ_school_val", True))
+        Me.maininc_chi_edu_college_school_val6.Location = New System.Drawing.Point(510, 19)
+        Me.maininc_chi_edu_college_school_val6.Name = "maininc_chi_edu_college_school_val6"
+        Me.maininc_chi_edu_college_school_val6.Size = New System.Drawing.Size(58, 19)
+        Me.maininc_chi_edu_college_school_val6.TabIndex = 16
+        '
+        'maininc_chi_edu_school_test_val_btn6
+        '
+        Me.maininc_chi_edu_school_test_val_btn6.Location = New System.Drawing.Point(620, 17)
+        Me.maininc_chi_edu_school_test_val_btn6.Name = "maininc_chi_edu_school_test_val_btn6"
+        Me.maininc_chi_edu_school_test_val_btn6.Size = New System.Drawing.Size(100, 23)
+        Me.maininc_chi_edu_school_test_val_btn6.TabIndex = 17
+        Me.maininc_chi_edu_school_test_val_btn6.Text = "教育費参考資料"
+        Me.maininc_chi_edu_school_test_val_btn6.UseVisualStyleBackColor = True
+        '
+        'maininc_chi_edu_school_type_panel6
+        '
+        Me.maininc_chi_edu_school_type_panel6.Controls.Add(Me.maininc_chi_edu_area_mno6)
+        Me.maininc_chi_edu_school_type_panel6.Controls.Add(Me.maininc_chi_edu_area_label6)
+        Me.maininc_chi_edu_school_type_panel6.Controls.Add(Me.maininc_chi_edu_study_mno6)
+        Me.maininc_chi_edu_school_type_panel6.Controls.Add(Me.maininc_chi_edu_colleges_label6)
+        Me.maininc_chi_edu_school_type_panel6.Controls.Add(Me.maininc_chi_edu_college_mno6)
+        Me.maininc_chi_edu_school_type_panel6.Controls.Add(Me.maininc_chi_edu_high_school_mno6)
+        Me.maininc_chi_edu_school_type_panel6.Controls.Add(Me.maininc_chi_edu_mid_school_mno6)
+        Me.maininc_chi_edu_school_type_panel6.Controls.Add(Me.maininc_chi_edu_ele_school_mno6)
+        Me.maininc_chi_edu_school_type_panel6.Controls.Add(Me.maininc_chi_edu_kind_school_mno6)
+        Me.maininc_chi_edu_school_type_panel6.Controls.Add(Me.maininc_chi_edu_school_type_label6)
+        Me.maininc_chi_edu_school_type_panel6.Controls.Add(Me.maininc_chi_edu_college_label6)
+        Me.maininc_chi_edu_school_type_panel6.Controls.Add(Me.maininc_chi_edu_high_school_label6)
+        Me.maininc_chi_edu_school_type_panel6.Controls.Add(Me.maininc_chi_edu_mid_school_label6)
+        Me.maininc_chi_edu_school_type_panel6.Controls.Add(Me.maininc_chi_edu_ele_school_label6)
+        Me.maininc_chi_edu_school_type_panel6.Controls.Add(Me.maininc_chi_edu_kind_school_label6)
+        Me.maininc_chi_edu_school_type_panel6.Location = New System.Drawing.Point(3, 26)
+        Me.maininc_chi_edu_school_type_panel6.Name = "maininc_chi_edu_school_type_panel6"
+        Me.maininc_chi_edu_school_type_panel6.Size = New System.Drawing.Size(941, 46)
+        Me.maininc_chi_edu_school_type_panel6.TabIndex = 10
+        '
+        'maininc_chi_edu_area_mno6
+        '
+        Me.maininc_chi_edu_area_mno6.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_6BindingSource, "area_mno", True))
+        Me.maininc_chi_edu_area_mno6.DataSource = Me.Areamst53BindingSource
+        Me.maininc_chi_edu_area_mno6.DisplayMember = "area_name"
+        Me.maininc_chi_edu_area_mno6.FormattingEnabled = True
+        Me.maininc_chi_edu_area_mno6.Location = New System.Drawing.Point(730, 19)
+        Me.maininc_chi_edu_area_mno6.Name = "maininc_chi_edu_area_mno6"
+        Me.maininc_chi_edu_area_mno6.Size = New System.Drawing.Size(100, 20)
+        Me.maininc_chi_edu_area_mno6.TabIndex = 0
+        Me.maininc_chi_edu_area_mno6.ValueMember = "area_name"
+        '
+        'maininc_chi_edu_area_label6
+        '
+        Me.maininc_chi_edu_area_label6.AutoSize = True
+        Me.maininc_chi_edu_area_label6.Location = New System.Drawing.Point(730, 3)
+        Me.maininc_chi_edu_area_label6.Name = "maininc_chi_edu_area_label6"
+        Me.maininc_chi_edu_area_label6.Size = New System.Drawing.Size(100, 12)
+        Me.maininc_chi_edu_area_label6.TabIndex = 1
+        Me.maininc_chi_edu_area_label6.Text = "住まい"
+        '
+        'maininc_chi_edu_study_mno6
+        '
+        Me.maininc_chi_edu_study_mno6.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_6BindingSource, "study_mno", True))
+        Me.maininc_chi_edu_study_mno6.DataSource = Me.Studymst53BindingSource
+        Me.maininc_chi_edu_study_mno6.DisplayMember = "study_name"
+        Me.maininc_chi_edu_study_mno6.FormattingEnabled = True
+        Me.maininc_chi_edu_study_mno6.Location = New System.Drawing.Point(620, 19)
+        Me.maininc_chi_edu_study_mno6.Name = "maininc_chi_edu_study_mno6"
+        Me.maininc_chi_edu_study_mno6.Size = New System.Drawing.Size(100, 20)
+        Me.maininc_chi_edu_study_mno6.TabIndex = 2
+        Me.maininc_chi_edu_study_mno6.ValueMember = "study_name"
+        '
+        'maininc_chi_edu_colleges_label6
+        '
+        Me.maininc_chi_edu_colleges_label6.AutoSize = True
+        Me.maininc_chi_edu_colleges_label6.Location = New System.Drawing.Point(620, 3)
+        Me.maininc_chi_edu_colleges_label6.Name = "maininc_chi_edu_colleges_label6"
+        Me.maininc_chi_edu_colleges_label6.Size = New System.Drawing.Size(100, 12)
+        Me.maininc_chi_edu_colleges_label6.TabIndex = 3
+        Me.maininc_chi_edu_colleges_label6.Text = "学部"
+        '
+        'maininc_chi_edu_college_mno6
+        '
+        Me.maininc_chi_edu_college_mno6.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_6BindingSource, "collenge_mno", True))
+        Me.maininc_chi_edu_college_mno6.DataSource = Me.Collengemst53BindingSource
+        Me.maininc_chi_edu_college_mno6.DisplayMember = "collenge_name"
+        Me.maininc_chi_edu_college_mno6.FormattingEnabled = True
+        Me.maininc_chi_edu_college_mno6.Location = New System.Drawing.Point(510, 19)
+        Me.maininc_chi_edu_college_mno6.Name = "maininc_chi_edu_college_mno6"
+        Me.maininc_chi_edu_college_mno6.Size = New System.Drawing.Size(100, 20)
+        Me.maininc_chi_edu_college_mno6.TabIndex = 4
+        Me.maininc_chi_edu_college_mno6.ValueMember = "collenge_name"
+        '
+        'maininc_chi_edu_high_school_mno6
+        '
+        Me.maininc_chi_edu_high_school_mno6.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_6BindingSource, "high_school_mno", True))
+        Me.maininc_chi_edu_high_school_mno6.DataSource = Me.Schoolmstmi5BindingSource
+        Me.maininc_chi_edu_high_school_mno6.DisplayMember = "school_name"
+        Me.maininc_chi_edu_high_school_mno6.FormattingEnabled = True
+        Me.maininc_chi_edu_high_school_mno6.Location = New System.Drawing.Point(400, 19)
+        Me.maininc_chi_edu_high_school_mno6.Name = "maininc_chi_edu_high_school_mno6"
+        Me.maininc_chi_edu_high_school_mno6.Size = New System.Drawing.Size(100, 20)
+        Me.maininc_chi_edu_high_school_mno6.TabIndex = 5
+        Me.maininc_chi_edu_high_school_mno6.ValueMember = "school_name"
+        '
+        'maininc_chi_edu_mid_school_mno6
+        '
+        Me.maininc_chi_edu_mid_school_mno6.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_6BindingSource, "mid_school_mno", True))
+        Me.maininc_chi_edu_mid_school_mno6.DataSource = Me.Schoolmstmi51BindingSource
+        Me.maininc_chi_edu_mid_school_mno6.DisplayMember = "school_name"
+        Me.maininc_chi_edu_mid_school_mno6.FormattingEnabled = True
+        Me.maininc_chi_edu_mid_school_mno6.Location = New System.Drawing.Point(290, 19)
+        Me.maininc_chi_edu_mid_school_mno6.Name = "maininc_chi_edu_mid_school_mno6"
+        Me.maininc_chi_edu_mid_school_mno6.Size = New System.Drawing.Size(100, 20)
+        Me.maininc_chi_edu_mid_school_mno6.TabIndex = 6
+        Me.maininc_chi_edu_mid_school_mno6.ValueMember = "school_name"
+        '
+        'maininc_chi_edu_ele_school_mno6
+        '
+        Me.maininc_chi_edu_ele_school_mno6.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_6BindingSource, "ele_school_mno", True))
+        Me.maininc_chi_edu_ele_school_mno6.DataSource = Me.Schoolmstmi52BindingSource
+        Me.maininc_chi_edu_ele_school_mno6.DisplayMember = "school_name"
+        Me.maininc_chi_edu_ele_school_mno6.FormattingEnabled = True
+        Me.maininc_chi_edu_ele_school_mno6.Location = New System.Drawing.Point(180, 19)
+        Me.maininc_chi_edu_ele_school_mno6.Name = "maininc_chi_edu_ele_school_mno6"
+        Me.maininc_chi_edu_ele_school_mno6.Size = New System.Drawing.Size(100, 20)
+        Me.maininc_chi_edu_ele_school_mno6.TabIndex = 7
+        Me.maininc_chi_edu_ele_school_mno6.ValueMember = "school_name"
+        '
+        'maininc_chi_edu_kind_school_mno6
+        '
+        Me.maininc_chi_edu_kind_school_mno6.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_6BindingSource, "kind_school_mno", True))
+        Me.maininc_chi_edu_kind_school_mno6.DataSource = Me.Schoolmstmi53BindingSource
+        Me.maininc_chi_edu_kind_school_mno6.DisplayMember = "school_name"
+        Me.maininc_chi_edu_kind_school_mno6.FormattingEnabled = True
+        Me.maininc_chi_edu_kind_school_mno6.Location = New System.Drawing.Point(70, 19)
+        Me.maininc_chi_edu_kind_school_mno6.Name = "maininc_chi_edu_kind_school_mno6"
+        Me.maininc_chi_edu_kind_school_mno6.Size = New System.Drawing.Size(100, 20)
+        Me.maininc_chi_edu_kind_school_mno6.TabIndex = 8
+        Me.maininc_chi_edu_kind_school_mno6.ValueMember = "school_name"
+        '
+        'maininc_chi_edu_school_type_label6
+        '
+        Me.maininc_chi_edu_school_type_label6.AutoSize = True
+        Me.maininc_chi_edu_school_type_label6.Location = New System.Drawing.Point(5, 24)
+        Me.maininc_chi_edu_school_type_label6.Name = "maininc_chi_edu_school_type_label6"
+        Me.maininc_chi_edu_school_type_label6.Size = New System.Drawing.Size(60, 12)
+        Me.maininc_chi_edu_school_type_label6.TabIndex = 9
+        Me.maininc_chi_edu_school_type_label6.Text = "学校種別"
+        '
+        'maininc_chi_edu_college_label6
+        '
+        Me.maininc_chi_edu_college_label6.AutoSize = True
+        Me.maininc_chi_edu_college_label6.Location = New System.Drawing.Point(510, 3)
+        Me.maininc_chi_edu_college_label6.Name = "maininc_chi_edu_college_label6"
+        Me.maininc_chi_edu_college_label6.Size = New System.Drawing.Size(100, 12)
+        Me.maininc_chi_edu_college_label6.TabIndex = 10
+        Me.maininc_chi_edu_college_label6.Text = "大学"
+        '
+        'maininc_chi_edu_high_school_label6
+        '
+        Me.maininc_chi_edu_high_school_label6.AutoSize = True
+        Me.maininc_chi_edu_high_school_label6.Location = New System.Drawing.Point(400, 3)
+        Me.maininc_chi_edu_high_school_label6.Name = "maininc_chi_edu_high_school_label6"
+        Me.maininc_chi_edu_high_school_label6.Size = New System.Drawing.Size(100, 12)
+        Me.maininc_chi_edu_high_school_label6.TabIndex = 11
+        Me.maininc_chi_edu_high_school_label6.Text = "高校"
+        '
+        'maininc_chi_edu_mid_school_label6
+        '
+        Me.maininc_chi_edu_mid_school_label6.AutoSize = True
+        Me.maininc_chi_edu_mid_school_label6.Location = New System.Drawing.Point(290, 3)
+        Me.maininc_chi_edu_mid_school_label6.Name = "maininc_chi_edu_mid_school_label6"
+        Me.maininc_chi_edu_mid_school_label6.Size = New System.Drawing.Size(100, 12)
+        Me.maininc_chi_edu_mid_school_label6.TabIndex = 12
+        Me.maininc_chi_edu_mid_school_label6.Text = "中学校"
+        '
+        'maininc_chi_edu_ele_school_label6
+        '
+        Me.maininc_chi_edu_ele_school_label6.AutoSize = True
+        Me.maininc_chi_edu_ele_school_label6.Location = New System.Drawing.Point(180, 3)
+        Me.maininc_chi_edu_ele_school_label6.Name = "maininc_chi_edu_ele_school_label6"
+        Me.maininc_chi_edu_ele_school_label6.Size = New System.Drawing.Size(100, 12)
+        Me.maininc_chi_edu_ele_school_label6.TabIndex = 13
+        Me.maininc_chi_edu_ele_school_label6.Text = "小学校"
+        '
+        'maininc_chi_edu_kind_school_label6
+        '
+        Me.maininc_chi_edu_kind_school_label6.AutoSize = True
+        Me.maininc_chi_edu_kind_school_label6.Location = New System.Drawing.Point(70, 3)
+        Me.maininc_chi_edu_kind_school_label6.Name = "maininc_chi_edu_kind_school_label6"
+        Me.maininc_chi_edu_kind_school_label6.Size = New System.Drawing.Size(100, 12)
+        Me.maininc_chi_edu_kind_school_label6.TabIndex = 14
+        Me.maininc_chi_edu_kind_school_label6.Text = "幼稚園"
+        '
+        'maininc_chi_edu_all_val_panel6
+        '
+        Me.maininc_chi_edu_all_val_panel6.Controls.Add(Me.maininc_chi_edu_all_vals_label6)
+        Me.maininc_chi_edu_all_val_panel6.Controls.Add(Me.maininc_chi_edu_all_val_label6)
+        Me.maininc_chi_edu_all_val_panel6.Controls.Add(Me.maininc_chi_edu_all_upval_label6)
+        Me.maininc_chi_edu_all_val_panel6.Location = New System.Drawing.Point(851, 74)
+        Me.maininc_chi_edu_all_val_panel6.Name = "maininc_chi_edu_all_val_panel6"
+        Me.maininc_chi_edu_all_val_panel6.Size = New System.Drawing.Size(91, 46)
+        Me.maininc_chi_edu_all_val_panel6.TabIndex = 11
+        '
+        'maininc_chi_edu_all_vals_label6
+        '
+        Me.maininc_chi_edu_all_vals_label6.AutoSize = True
+        Me.maininc_chi_edu_all_vals_label6.Location = New System.Drawing.Point(3, 3)
+        Me.maininc_chi_edu_all_vals_label6.Name = "maininc_chi_edu_all_vals_label6"
+        Me.maininc_chi_edu_all_vals_label6.Size = New System.Drawing.Size(60, 12)
+        Me.maininc_chi_edu_all_vals_label6.TabIndex = 0
+        Me.maininc_chi_edu_all_vals_label6.Text = "合計金額"
+        '
+        'maininc_chi_edu_all_val_label6
+        '
+        Me.maininc_chi_edu_all_val_label6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_6BindingSource, "all_val", True))
+        Me.maininc_chi_edu_all_val_label6.Location = New System.Drawing.Point(3, 17)
+        Me.maininc_chi_edu_all_val_label6.Name = "maininc_chi_edu_all_val_label6"
+        Me.maininc_chi_edu_all_val_label6.Size = New System.Drawing.Size(80, 12)
+        Me.maininc_chi_edu_all_val_label6.TabIndex = 1
+        '
+        'maininc_chi_edu_all_upval_label6
+        '
+        Me.maininc_chi_edu_all_upval_label6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_6BindingSource, "upall_val", True))
+        Me.maininc_chi_edu_all_upval_label6.Location = New System.Drawing.Point(3, 30)
+        Me.maininc_chi_edu_all_upval_label6.Name = "maininc_chi_edu_all_upval_label6"
+        Me.maininc_chi_edu_all_upval_label6.Size = New System.Drawing.Size(80, 12)
+        Me.maininc_chi_edu_all_upval_label6.TabIndex = 2
+        '
+        'maininc_chi_edu7
+        '
+        Me.maininc_chi_edu7.Controls.Add(Me.maininc_chi_edu_grade_label7)
+        Me.maininc_chi_edu7.Controls.Add(Me.maininc_chi_edu_year_label7)
+        Me.maininc_chi_edu7.Controls.Add(Me.maininc_chi_edu_year_text7)
+        Me.maininc_chi_edu7.Controls.Add(Me.maininc_chi_edu_status_label7)
+        Me.maininc_chi_edu7.Controls.Add(Me.maininc_chi_edu_status_combo7)
+        Me.maininc_chi_edu7.Controls.Add(Me.maininc_chi_edu_fs_age_label7)
+        Me.maininc_chi_edu7.Controls.Add(Me.maininc_chi_edu_age_label7)
+        Me.maininc_chi_edu7.Controls.Add(Me.maininc_chi_edu_fsno_label7)
+        Me.maininc_chi_edu7.Controls.Add(Me.maininc_chi_edu_fsno_text7)
+        Me.maininc_chi_edu7.Controls.Add(Me.maininc_chi_edu_school_val_panel7)
+        Me.maininc_chi_edu7.Controls.Add(Me.maininc_chi_edu_school_type_panel7)
+        Me.maininc_chi_edu7.Controls.Add(Me.maininc_chi_edu_all_val_panel7)
+        Me.maininc_chi_edu7.Dock = System.Windows.Forms.DockStyle.Top
+        Me.maininc_chi_edu7.Location = New System.Drawing.Point(6, 806)
+        Me.maininc_chi_edu7.Name = "maininc_chi_edu7"
+        Me.maininc_chi_edu7.Size = New System.Drawing.Size(951, 124)
+        Me.maininc_chi_edu7.TabIndex = 8
+        '
         'maininc_chi_edu_grade_label7
         '
         Me.maininc_chi_edu_grade_label7.AutoSize = True
@@ -99,7 +3215,6 @@ Partial Class Form1
         Me.maininc_chi_edu_school_val_panel7.Controls.Add(Me.maininc_chi_edu_kind_val_det_btn7)
         Me.maininc_chi_edu_school_val_panel7.Controls.Add(Me.maininc_chi_edu_kind_val_label7)
         Me.maininc_chi_edu_school_val_panel7.Controls.Add(Me.maininc_chi_edu_school_val_label7)
-        Me.maininc_chi_edu_school_val_panel7.Controls.Add(Me.maininc_chi_edu_all_val_label7)
         Me.maininc_chi_edu_school_val_panel7.Controls.Add(Me.maininc_chi_edu_ele_school_val7)
         Me.maininc_chi_edu_school_val_panel7.Controls.Add(Me.maininc_chi_edu_mid_school_val7)
         Me.maininc_chi_edu_school_val_panel7.Controls.Add(Me.maininc_chi_edu_high_school_val7)
@@ -226,21 +3341,13 @@ Partial Class Form1
         Me.maininc_chi_edu_school_val_label7.TabIndex = 12
         Me.maininc_chi_edu_school_val_label7.Text = "教育費"
         '
-        'maininc_chi_edu_all_val_label7
-        '
-        Me.maininc_chi_edu_all_val_label7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_7BindingSource, "all_val", True))
-        Me.maininc_chi_edu_all_val_label7.Location = New System.Drawing.Point(3, 17)
-        Me.maininc_chi_edu_all_val_label7.Name = "maininc_chi_edu_all_val_label7"
-        Me.maininc_chi_edu_all_val_label7.Size = New System.Drawing.Size(80, 12)
-        Me.maininc_chi_edu_all_val_label7.TabIndex = 13
-        '
         'maininc_chi_edu_ele_school_val7
         '
         Me.maininc_chi_edu_ele_school_val7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_7BindingSource, "ele_school_val", True))
         Me.maininc_chi_edu_ele_school_val7.Location = New System.Drawing.Point(180, 19)
         Me.maininc_chi_edu_ele_school_val7.Name = "maininc_chi_edu_ele_school_val7"
         Me.maininc_chi_edu_ele_school_val7.Size = New System.Drawing.Size(58, 19)
-        Me.maininc_chi_edu_ele_school_val7.TabIndex = 14
+        Me.maininc_chi_edu_ele_school_val7.TabIndex = 13
         '
         'maininc_chi_edu_mid_school_val7
         '
@@ -248,7 +3355,7 @@ Partial Class Form1
         Me.maininc_chi_edu_mid_school_val7.Location = New System.Drawing.Point(290, 19)
         Me.maininc_chi_edu_mid_school_val7.Name = "maininc_chi_edu_mid_school_val7"
         Me.maininc_chi_edu_mid_school_val7.Size = New System.Drawing.Size(58, 19)
-        Me.maininc_chi_edu_mid_school_val7.TabIndex = 15
+        Me.maininc_chi_edu_mid_school_val7.TabIndex = 14
         '
         'maininc_chi_edu_high_school_val7
         '
@@ -256,7 +3363,7 @@ Partial Class Form1
         Me.maininc_chi_edu_high_school_val7.Location = New System.Drawing.Point(400, 19)
         Me.maininc_chi_edu_high_school_val7.Name = "maininc_chi_edu_high_school_val7"
         Me.maininc_chi_edu_high_school_val7.Size = New System.Drawing.Size(58, 19)
-        Me.maininc_chi_edu_high_school_val7.TabIndex = 16
+        Me.maininc_chi_edu_high_school_val7.TabIndex = 15
         '
         'maininc_chi_edu_college_school_val7
         '
@@ -264,14 +3371,14 @@ Partial Class Form1
         Me.maininc_chi_edu_college_school_val7.Location = New System.Drawing.Point(510, 19)
         Me.maininc_chi_edu_college_school_val7.Name = "maininc_chi_edu_college_school_val7"
         Me.maininc_chi_edu_college_school_val7.Size = New System.Drawing.Size(58, 19)
-        Me.maininc_chi_edu_college_school_val7.TabIndex = 17
+        Me.maininc_chi_edu_college_school_val7.TabIndex = 16
         '
         'maininc_chi_edu_school_test_val_btn7
         '
         Me.maininc_chi_edu_school_test_val_btn7.Location = New System.Drawing.Point(620, 17)
         Me.maininc_chi_edu_school_test_val_btn7.Name = "maininc_chi_edu_school_test_val_btn7"
         Me.maininc_chi_edu_school_test_val_btn7.Size = New System.Drawing.Size(100, 23)
-        Me.maininc_chi_edu_school_test_val_btn7.TabIndex = 18
+        Me.maininc_chi_edu_school_test_val_btn7.TabIndex = 17
         Me.maininc_chi_edu_school_test_val_btn7.Text = "教育費参考資料"
         Me.maininc_chi_edu_school_test_val_btn7.UseVisualStyleBackColor = True
         '
@@ -456,6 +3563,7 @@ Partial Class Form1
         'maininc_chi_edu_all_val_panel7
         '
         Me.maininc_chi_edu_all_val_panel7.Controls.Add(Me.maininc_chi_edu_all_vals_label7)
+        Me.maininc_chi_edu_all_val_panel7.Controls.Add(Me.maininc_chi_edu_all_val_label7)
         Me.maininc_chi_edu_all_val_panel7.Controls.Add(Me.maininc_chi_edu_all_upval_label7)
         Me.maininc_chi_edu_all_val_panel7.Location = New System.Drawing.Point(851, 74)
         Me.maininc_chi_edu_all_val_panel7.Name = "maininc_chi_edu_all_val_panel7"
@@ -471,13 +3579,21 @@ Partial Class Form1
         Me.maininc_chi_edu_all_vals_label7.TabIndex = 0
         Me.maininc_chi_edu_all_vals_label7.Text = "合計金額"
         '
+        'maininc_chi_edu_all_val_label7
+        '
+        Me.maininc_chi_edu_all_val_label7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_7BindingSource, "all_val", True))
+        Me.maininc_chi_edu_all_val_label7.Location = New System.Drawing.Point(3, 17)
+        Me.maininc_chi_edu_all_val_label7.Name = "maininc_chi_edu_all_val_label7"
+        Me.maininc_chi_edu_all_val_label7.Size = New System.Drawing.Size(80, 12)
+        Me.maininc_chi_edu_all_val_label7.TabIndex = 1
+        '
         'maininc_chi_edu_all_upval_label7
         '
         Me.maininc_chi_edu_all_upval_label7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_7BindingSource, "upall_val", True))
         Me.maininc_chi_edu_all_upval_label7.Location = New System.Drawing.Point(3, 30)
         Me.maininc_chi_edu_all_upval_label7.Name = "maininc_chi_edu_all_upval_label7"
         Me.maininc_chi_edu_all_upval_label7.Size = New System.Drawing.Size(80, 12)
-        Me.maininc_chi_edu_all_upval_label7.TabIndex = 1
+        Me.maininc_chi_edu_all_upval_label7.TabIndex = 2
         '
         'maininc_chi_edu8
         '
@@ -493,10 +3609,11 @@ Partial Class Form1
         Me.maininc_chi_edu8.Controls.Add(Me.maininc_chi_edu_school_type_panel8)
         Me.maininc_chi_edu8.Controls.Add(Me.maininc_chi_edu_school_val_panel8)
         Me.maininc_chi_edu8.Controls.Add(Me.maininc_chi_edu_all_val_panel8)
-        Me.maininc_chi_edu8.Location = New System.Drawing.Point(6, 166)
+        Me.maininc_chi_edu8.Dock = System.Windows.Forms.DockStyle.Top
+        Me.maininc_chi_edu8.Location = New System.Drawing.Point(6, 934)
         Me.maininc_chi_edu8.Name = "maininc_chi_edu8"
         Me.maininc_chi_edu8.Size = New System.Drawing.Size(951, 124)
-        Me.maininc_chi_edu8.TabIndex = 3
+        Me.maininc_chi_edu8.TabIndex = 9
         '
         'maininc_chi_edu_grade_label8
         '
@@ -769,7 +3886,6 @@ Partial Class Form1
         Me.maininc_chi_edu_school_val_panel8.Controls.Add(Me.maininc_chi_edu_kind_val_det_btn8)
         Me.maininc_chi_edu_school_val_panel8.Controls.Add(Me.maininc_chi_edu_kind_val_label8)
         Me.maininc_chi_edu_school_val_panel8.Controls.Add(Me.maininc_chi_edu_school_val_label8)
-        Me.maininc_chi_edu_school_val_panel8.Controls.Add(Me.maininc_chi_edu_all_val_label8)
         Me.maininc_chi_edu_school_val_panel8.Controls.Add(Me.maininc_chi_edu_ele_school_val8)
         Me.maininc_chi_edu_school_val_panel8.Controls.Add(Me.maininc_chi_edu_mid_school_val8)
         Me.maininc_chi_edu_school_val_panel8.Controls.Add(Me.maininc_chi_edu_high_school_val8)
@@ -903,21 +4019,13 @@ Partial Class Form1
         Me.maininc_chi_edu_school_val_label8.TabIndex = 13
         Me.maininc_chi_edu_school_val_label8.Text = "教育費"
         '
-        'maininc_chi_edu_all_val_label8
-        '
-        Me.maininc_chi_edu_all_val_label8.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_8BindingSource, "all_val", True))
-        Me.maininc_chi_edu_all_val_label8.Location = New System.Drawing.Point(3, 17)
-        Me.maininc_chi_edu_all_val_label8.Name = "maininc_chi_edu_all_val_label8"
-        Me.maininc_chi_edu_all_val_label8.Size = New System.Drawing.Size(80, 12)
-        Me.maininc_chi_edu_all_val_label8.TabIndex = 14
-        '
         'maininc_chi_edu_ele_school_val8
         '
         Me.maininc_chi_edu_ele_school_val8.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_8BindingSource, "ele_school_val", True))
         Me.maininc_chi_edu_ele_school_val8.Location = New System.Drawing.Point(180, 19)
         Me.maininc_chi_edu_ele_school_val8.Name = "maininc_chi_edu_ele_school_val8"
         Me.maininc_chi_edu_ele_school_val8.Size = New System.Drawing.Size(58, 19)
-        Me.maininc_chi_edu_ele_school_val8.TabIndex = 15
+        Me.maininc_chi_edu_ele_school_val8.TabIndex = 14
         '
         'maininc_chi_edu_mid_school_val8
         '
@@ -925,7 +4033,7 @@ Partial Class Form1
         Me.maininc_chi_edu_mid_school_val8.Location = New System.Drawing.Point(290, 19)
         Me.maininc_chi_edu_mid_school_val8.Name = "maininc_chi_edu_mid_school_val8"
         Me.maininc_chi_edu_mid_school_val8.Size = New System.Drawing.Size(58, 19)
-        Me.maininc_chi_edu_mid_school_val8.TabIndex = 16
+        Me.maininc_chi_edu_mid_school_val8.TabIndex = 15
         '
         'maininc_chi_edu_high_school_val8
         '
@@ -933,20 +4041,21 @@ Partial Class Form1
         Me.maininc_chi_edu_high_school_val8.Location = New System.Drawing.Point(400, 19)
         Me.maininc_chi_edu_high_school_val8.Name = "maininc_chi_edu_high_school_val8"
         Me.maininc_chi_edu_high_school_val8.Size = New System.Drawing.Size(58, 19)
-        Me.maininc_chi_edu_high_school_val8.TabIndex = 17
+        Me.maininc_chi_edu_high_school_val8.TabIndex = 16
         '
         'maininc_chi_edu_school_test_val_btn8
         '
         Me.maininc_chi_edu_school_test_val_btn8.Location = New System.Drawing.Point(620, 17)
         Me.maininc_chi_edu_school_test_val_btn8.Name = "maininc_chi_edu_school_test_val_btn8"
         Me.maininc_chi_edu_school_test_val_btn8.Size = New System.Drawing.Size(100, 23)
-        Me.maininc_chi_edu_school_test_val_btn8.TabIndex = 18
+        Me.maininc_chi_edu_school_test_val_btn8.TabIndex = 17
         Me.maininc_chi_edu_school_test_val_btn8.Text = "教育費参考資料"
         Me.maininc_chi_edu_school_test_val_btn8.UseVisualStyleBackColor = True
         '
         'maininc_chi_edu_all_val_panel8
         '
         Me.maininc_chi_edu_all_val_panel8.Controls.Add(Me.maininc_chi_edu_all_vals_label8)
+        Me.maininc_chi_edu_all_val_panel8.Controls.Add(Me.maininc_chi_edu_all_val_label8)
         Me.maininc_chi_edu_all_val_panel8.Controls.Add(Me.maininc_chi_edu_all_upval_label8)
         Me.maininc_chi_edu_all_val_panel8.Location = New System.Drawing.Point(851, 74)
         Me.maininc_chi_edu_all_val_panel8.Name = "maininc_chi_edu_all_val_panel8"
@@ -962,2964 +4071,27 @@ Partial Class Form1
         Me.maininc_chi_edu_all_vals_label8.TabIndex = 0
         Me.maininc_chi_edu_all_vals_label8.Text = "合計金額"
         '
+        'maininc_chi_edu_all_val_label8
+        '
+        Me.maininc_chi_edu_all_val_label8.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_8BindingSource, "all_val", True))
+        Me.maininc_chi_edu_all_val_label8.Location = New System.Drawing.Point(3, 17)
+        Me.maininc_chi_edu_all_val_label8.Name = "maininc_chi_edu_all_val_label8"
+        Me.maininc_chi_edu_all_val_label8.Size = New System.Drawing.Size(80, 12)
+        Me.maininc_chi_edu_all_val_label8.TabIndex = 1
+        '
         'maininc_chi_edu_all_upval_label8
         '
         Me.maininc_chi_edu_all_upval_label8.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_8BindingSource, "upall_val", True))
         Me.maininc_chi_edu_all_upval_label8.Location = New System.Drawing.Point(3, 30)
         Me.maininc_chi_edu_all_upval_label8.Name = "maininc_chi_edu_all_upval_label8"
         Me.maininc_chi_edu_all_upval_label8.Size = New System.Drawing.Size(80, 12)
-        Me.maininc_chi_edu_all_upval_label8.TabIndex = 1
-        '
-        'maininc_chi_edu6
-        '
-        Me.maininc_chi_edu6.Controls.Add(Me.maininc_chi_edu_grade_label6)
-        Me.maininc_chi_edu6.Controls.Add(Me.maininc_chi_edu_year_label6)
-        Me.maininc_chi_edu6.Controls.Add(Me.maininc_chi_edu_year_text6)
-        Me.maininc_chi_edu6.Controls.Add(Me.maininc_chi_edu_status_label6)
-        Me.maininc_chi_edu6.Controls.Add(Me.maininc_chi_edu_status_combo6)
-        Me.maininc_chi_edu6.Controls.Add(Me.maininc_chi_edu_fs_age_label6)
-        Me.maininc_chi_edu6.Controls.Add(Me.maininc_chi_edu_age_label6)
-        Me.maininc_chi_edu6.Controls.Add(Me.maininc_chi_edu_fsno_label6)
-        Me.maininc_chi_edu6.Controls.Add(Me.maininc_chi_edu_fsno_text6)
-        Me.maininc_chi_edu6.Controls.Add(Me.maininc_chi_edu_school_val_panel6)
-        Me.maininc_chi_edu6.Controls.Add(Me.maininc_chi_edu_school_type_panel6)
-        Me.maininc_chi_edu6.Controls.Add(Me.maininc_chi_edu_all_val_panel6)
-        Me.maininc_chi_edu6.Location = New System.Drawing.Point(6, 294)
-        Me.maininc_chi_edu6.Name = "maininc_chi_edu6"
-        Me.maininc_chi_edu6.Size = New System.Drawing.Size(951, 124)
-        Me.maininc_chi_edu6.TabIndex = 4
-        '
-        'maininc_chi_edu_grade_label6
-        '
-        Me.maininc_chi_edu_grade_label6.AutoSize = True
-        Me.maininc_chi_edu_grade_label6.Location = New System.Drawing.Point(413, 8)
-        Me.maininc_chi_edu_grade_label6.Name = "maininc_chi_edu_grade_label6"
-        Me.maininc_chi_edu_grade_label6.Size = New System.Drawing.Size(30, 12)
-        Me.maininc_chi_edu_grade_label6.TabIndex = 0
-        Me.maininc_chi_edu_grade_label6.Text = "年生"
-        '
-        'maininc_chi_edu_year_label6
-        '
-        Me.maininc_chi_edu_year_label6.AutoSize = True
-        Me.maininc_chi_edu_year_label6.Location = New System.Drawing.Point(351, 8)
-        Me.maininc_chi_edu_year_label6.Name = "maininc_chi_edu_year_label6"
-        Me.maininc_chi_edu_year_label6.Size = New System.Drawing.Size(30, 12)
-        Me.maininc_chi_edu_year_label6.TabIndex = 1
-        Me.maininc_chi_edu_year_label6.Text = "学年"
-        '
-        'maininc_chi_edu_year_text6
-        '
-        Me.maininc_chi_edu_year_text6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_6BindingSource, "sch_status_grade", True))
-        Me.maininc_chi_edu_year_text6.Location = New System.Drawing.Point(387, 8)
-        Me.maininc_chi_edu_year_text6.Name = "maininc_chi_edu_year_text6"
-        Me.maininc_chi_edu_year_text6.Size = New System.Drawing.Size(20, 12)
-        Me.maininc_chi_edu_year_text6.TabIndex = 2
-        '
-        'maininc_chi_edu_status_label6
-        '
-        Me.maininc_chi_edu_status_label6.AutoSize = True
-        Me.maininc_chi_edu_status_label6.Location = New System.Drawing.Point(229, 8)
-        Me.maininc_chi_edu_status_label6.Name = "maininc_chi_edu_status_label6"
-        Me.maininc_chi_edu_status_label6.Size = New System.Drawing.Size(50, 12)
-        Me.maininc_chi_edu_status_label6.TabIndex = 3
-        Me.maininc_chi_edu_status_label6.Text = "就学状況"
-        '
-        'maininc_chi_edu_status_combo6
-        '
-        Me.maininc_chi_edu_status_combo6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_6BindingSource, "sch_status_mno", True))
-        Me.maininc_chi_edu_status_combo6.Location = New System.Drawing.Point(285, 8)
-        Me.maininc_chi_edu_status_combo6.Name = "maininc_chi_edu_status_combo6"
-        Me.maininc_chi_edu_status_combo6.Size = New System.Drawing.Size(60, 12)
-        Me.maininc_chi_edu_status_combo6.TabIndex = 4
-        '
-        'maininc_chi_edu_fs_age_label6
-        '
-        Me.maininc_chi_edu_fs_age_label6.AutoSize = True
-        Me.maininc_chi_edu_fs_age_label6.Location = New System.Drawing.Point(183, 8)
-        Me.maininc_chi_edu_fs_age_label6.Name = "maininc_chi_edu_fs_age_label6"
-        Me.maininc_chi_edu_fs_age_label6.Size = New System.Drawing.Size(40, 12)
-        Me.maininc_chi_edu_fs_age_label6.TabIndex = 5
-        '
-        'maininc_chi_edu_age_label6
-        '
-        Me.maininc_chi_edu_age_label6.AutoSize = True
-        Me.maininc_chi_edu_age_label6.Location = New System.Drawing.Point(147, 8)
-        Me.maininc_chi_edu_age_label6.Name = "maininc_chi_edu_age_label6"
-        Me.maininc_chi_edu_age_label6.Size = New System.Drawing.Size(30, 12)
-        Me.maininc_chi_edu_age_label6.TabIndex = 6
-        Me.maininc_chi_edu_age_label6.Text = "年齢"
-        '
-        'maininc_chi_edu_fsno_label6
-        '
-        Me.maininc_chi_edu_fsno_label6.AutoSize = True
-        Me.maininc_chi_edu_fsno_label6.Location = New System.Drawing.Point(5, 8)
-        Me.maininc_chi_edu_fsno_label6.Name = "maininc_chi_edu_fsno_label6"
-        Me.maininc_chi_edu_fsno_label6.Size = New System.Drawing.Size(40, 12)
-        Me.maininc_chi_edu_fsno_label6.TabIndex = 7
-        Me.maininc_chi_edu_fsno_label6.Text = "お子様"
-        '
-        'maininc_chi_edu_fsno_text6
-        '
-        Me.maininc_chi_edu_fsno_text6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_6BindingSource, "child_edu_fs_no", True))
-        Me.maininc_chi_edu_fsno_text6.Location = New System.Drawing.Point(51, 8)
-        Me.maininc_chi_edu_fsno_text6.Name = "maininc_chi_edu_fsno_text6"
-        Me.maininc_chi_edu_fsno_text6.Size = New System.Drawing.Size(90, 12)
-        Me.maininc_chi_edu_fsno_text6.TabIndex = 8
-        '
-        'maininc_chi_edu_school_val_panel6
-        '
-        Me.maininc_chi_edu_school_val_panel6.Controls.Add(Me.maininc_chi_edu_kind_school_val6)
-        Me.maininc_chi_edu_school_val_panel6.Controls.Add(Me.maininc_chi_edu_colleges_val_label6)
-        Me.maininc_chi_edu_school_val_panel6.Controls.Add(Me.maininc_chi_edu_college_val_det_btn6)
-        Me.maininc_chi_edu_school_val_panel6.Controls.Add(Me.maininc_chi_edu_college_val_label6)
-        Me.maininc_chi_edu_school_val_panel6.Controls.Add(Me.maininc_chi_edu_high_val_det_btn6)
-        Me.maininc_chi_edu_school_val_panel6.Controls.Add(Me.maininc_chi_edu_high_val_label6)
-        Me.maininc_chi_edu_school_val_panel6.Controls.Add(Me.maininc_chi_edu_mid_val_det_btn6)
-        Me.maininc_chi_edu_school_val_panel6.Controls.Add(Me.maininc_chi_edu_mid_val_label6)
-        Me.maininc_chi_edu_school_val_panel6.Controls.Add(Me.maininc_chi_edu_ele_val_det_btn6)
-        Me.maininc_chi_edu_school_val_panel6.Controls.Add(Me.maininc_hi_edu_ele_val_label6)
-        Me.maininc_chi_edu_school_val_panel6.Controls.Add(Me.maininc_chi_edu_kind_val_det_btn6)
-        Me.maininc_chi_edu_school_val_panel6.Controls.Add(Me.maininc_chi_edu_kind_val_label6)
-        Me.maininc_chi_edu_school_val_panel6.Controls.Add(Me.maininc_chi_edu_school_val_label6)
-        Me.maininc_chi_edu_school_val_panel6.Controls.Add(Me.maininc_chi_edu_all_val_label6)
-        Me.maininc_chi_edu_school_val_panel6.Controls.Add(Me.maininc_chi_edu_ele_school_val6)
-        Me.maininc_chi_edu_school_val_panel6.Controls.Add(Me.maininc_chi_edu_mid_school_val6)
-        Me.maininc_chi_edu_school_val_panel6.Controls.Add(Me.maininc_chi_edu_high_school_val6)
-        Me.maininc_chi_edu_school_val_panel6.Controls.Add(Me.maininc_chi_edu_college_school_val6)
-        Me.maininc_chi_edu_school_val_panel6.Controls.Add(Me.maininc_chi_edu_school_test_val_btn6)
-        Me.maininc_chi_edu_school_val_panel6.Location = New System.Drawing.Point(3, 74)
-        Me.maininc_chi_edu_school_val_panel6.Name = "maininc_chi_edu_school_val_panel6"
-        Me.maininc_chi_edu_school_val_panel6.Size = New System.Drawing.Size(845, 46)
-        Me.maininc_chi_edu_school_val_panel6.TabIndex = 9
-        '
-        'maininc_chi_edu_kind_school_val6
-        '
-        Me.maininc_chi_edu_kind_school_val6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_6BindingSource, "kind_school_val", True))
-        Me.maininc_chi_edu_kind_school_val6.Location = New System.Drawing.Point(70, 19)
-        Me.maininc_chi_edu_kind_school_val6.Name = "maininc_chi_edu_kind_school_val6"
-        Me.maininc_chi_edu_kind_school_val6.Size = New System.Drawing.Size(58, 19)
-        Me.maininc_chi_edu_kind_school_val6.TabIndex = 0
-        '
-        'maininc_chi_edu_colleges_val_label6
-        '
-        Me.maininc_chi_edu_colleges_val_label6.AutoSize = True
-        Me.maininc_chi_edu_colleges_val_label6.Location = New System.Drawing.Point(620, 3)
-        Me.maininc_chi_edu_colleges_val_label6.Name = "maininc_chi_edu_colleges_val_label6"
-        Me.maininc_chi_edu_colleges_val_label6.Size = New System.Drawing.Size(100, 12)
-        Me.maininc_chi_edu_colleges_val_label6.TabIndex = 1
-        Me.maininc_chi_edu_colleges_val_label6.Text = "大学等"
-        '
-        'maininc_chi_edu_college_val_det_btn6
-        '
-        Me.maininc_chi_edu_college_val_det_btn6.Location = New System.Drawing.Point(570, 18)
-        Me.maininc_chi_edu_college_val_det_btn6.Name = "maininc_chi_edu_college_val_det_btn6"
-        Me.maininc_chi_edu_college_val_det_btn6.Size = New System.Drawing.Size(40, 21)
-        Me.maininc_chi_edu_college_val_det_btn6.TabIndex = 2
-        Me.maininc_chi_edu_college_val_det_btn6.Text = "詳細"
-        Me.maininc_chi_edu_college_val_det_btn6.UseVisualStyleBackColor = True
-        '
-        'maininc_chi_edu_college_val_label6
-        '
-        Me.maininc_chi_edu_college_val_label6.AutoSize = True
-        Me.maininc_chi_edu_college_val_label6.Location = New System.Drawing.Point(510, 3)
-        Me.maininc_chi_edu_college_val_label6.Name = "maininc_chi_edu_college_val_label6"
-        Me.maininc_chi_edu_college_val_label6.Size = New System.Drawing.Size(100, 12)
-        Me.maininc_chi_edu_college_val_label6.TabIndex = 3
-        Me.maininc_chi_edu_college_val_label6.Text = "大学"
-        '
-        'maininc_chi_edu_high_val_det_btn6
-        '
-        Me.maininc_chi_edu_high_val_det_btn6.Location = New System.Drawing.Point(460, 18)
-        Me.maininc_chi_edu_high_val_det_btn6.Name = "maininc_chi_edu_high_val_det_btn6"
-        Me.maininc_chi_edu_high_val_det_btn6.Size = New System.Drawing.Size(40, 21)
-        Me.maininc_chi_edu_high_val_det_btn6.TabIndex = 4
-        Me.maininc_chi_edu_high_val_det_btn6.Text = "詳細"
-        Me.maininc_chi_edu_high_val_det_btn6.UseVisualStyleBackColor = True
-        '
-        'maininc_chi_edu_high_val_label6
-        '
-        Me.maininc_chi_edu_high_val_label6.AutoSize = True
-        Me.maininc_chi_edu_high_val_label6.Location = New System.Drawing.Point(400, 3)
-        Me.maininc_chi_edu_high_val_label6.Name = "maininc_chi_edu_high_val_label6"
-        Me.maininc_chi_edu_high_val_label6.Size = New System.Drawing.Size(100, 12)
-        Me.maininc_chi_edu_high_val_label6.TabIndex = 5
-        Me.maininc_chi_edu_high_val_label6.Text = "高校"
-        '
-        'maininc_chi_edu_mid_val_det_btn6
-        '
-        Me.maininc_chi_edu_mid_val_det_btn6.Location = New System.Drawing.Point(350, 18)
-        Me.maininc_chi_edu_mid_val_det_btn6.Name = "maininc_chi_edu_mid_val_det_btn6"
-        Me.maininc_chi_edu_mid_val_det_btn6.Size = New System.Drawing.Size(40, 21)
-        Me.maininc_chi_edu_mid_val_det_btn6.TabIndex = 6
-        Me.maininc_chi_edu_mid_val_det_btn6.Text = "詳細"
-        Me.maininc_chi_edu_mid_val_det_btn6.UseVisualStyleBackColor = True
-        '
-        'maininc_chi_edu_mid_val_label6
-        '
-        Me.maininc_chi_edu_mid_val_label6.AutoSize = True
-        Me.maininc_chi_edu_mid_val_label6.Location = New System.Drawing.Point(290, 3)
-        Me.maininc_chi_edu_mid_val_label6.Name = "maininc_chi_edu_mid_val_label6"
-        Me.maininc_chi_edu_mid_val_label6.Size = New System.Drawing.Size(100, 12)
-        Me.maininc_chi_edu_mid_val_label6.TabIndex = 7
-        Me.maininc_chi_edu_mid_val_label6.Text = "中学校"
-        '
-        'maininc_chi_edu_ele_val_det_btn6
-        '
-        Me.maininc_chi_edu_ele_val_det_btn6.Location = New System.Drawing.Point(240, 18)
-        Me.maininc_chi_edu_ele_val_det_btn6.Name = "maininc_chi_edu_ele_val_det_btn6"
-        Me.maininc_chi_edu_ele_val_det_btn6.Size = New System.Drawing.Size(40, 21)
-        Me.maininc_chi_edu_ele_val_det_btn6.TabIndex = 8
-        Me.maininc_chi_edu_ele_val_det_btn6.Text = "詳細"
-        Me.maininc_chi_edu_ele_val_det_btn6.UseVisualStyleBackColor = True
-        '
-        'maininc_hi_edu_ele_val_label6
-        '
-        Me.maininc_hi_edu_ele_val_label6.AutoSize = True
-        Me.maininc_hi_edu_ele_val_label6.Location = New System.Drawing.Point(180, 3)
-        Me.maininc_hi_edu_ele_val_label6.Name = "maininc_hi_edu_ele_val_label6"
-        Me.maininc_hi_edu_ele_val_label6.Size = New System.Drawing.Size(100, 12)
-        Me.maininc_hi_edu_ele_val_label6.TabIndex = 9
-        Me.maininc_hi_edu_ele_val_label6.Text = "小学校"
-        '
-        'maininc_chi_edu_kind_val_det_btn6
-        '
-        Me.maininc_chi_edu_kind_val_det_btn6.Location = New System.Drawing.Point(130, 18)
-        Me.maininc_chi_edu_kind_val_det_btn6.Name = "maininc_chi_edu_kind_val_det_btn6"
-        Me.maininc_chi_edu_kind_val_det_btn6.Size = New System.Drawing.Size(40, 21)
-        Me.maininc_chi_edu_kind_val_det_btn6.TabIndex = 10
-        Me.maininc_chi_edu_kind_val_det_btn6.Text = "詳細"
-        Me.maininc_chi_edu_kind_val_det_btn6.UseVisualStyleBackColor = True
-        '
-        'maininc_chi_edu_kind_val_label6
-        '
-        Me.maininc_chi_edu_kind_val_label6.AutoSize = True
-        Me.maininc_chi_edu_kind_val_label6.Location = New System.Drawing.Point(70, 3)
-        Me.maininc_chi_edu_kind_val_label6.Name = "maininc_chi_edu_kind_val_label6"
-        Me.maininc_chi_edu_kind_val_label6.Size = New System.Drawing.Size(100, 12)
-        Me.maininc_chi_edu_kind_val_label6.TabIndex = 11
-        Me.maininc_chi_edu_kind_val_label6.Text = "幼稚園"
-        '
-        'maininc_chi_edu_school_val_label6
-        '
-        Me.maininc_chi_edu_school_val_label6.AutoSize = True
-        Me.maininc_chi_edu_school_val_label6.Location = New System.Drawing.Point(5, 24)
-        Me.maininc_chi_edu_school_val_label6.Name = "maininc_chi_edu_school_val_label6"
-        Me.maininc_chi_edu_school_val_label6.Size = New System.Drawing.Size(60, 12)
-        Me.maininc_chi_edu_school_val_label6.TabIndex = 12
-        Me.maininc_chi_edu_school_val_label6.Text = "教育費"
-        '
-        'maininc_chi_edu_all_val_label6
-        '
-        Me.maininc_chi_edu_all_val_label6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_6BindingSource, "all_val", True))
-        Me.maininc_chi_edu_all_val_label6.Location = New System.Drawing.Point(3, 17)
-        Me.maininc_chi_edu_all_val_label6.Name = "maininc_chi_edu_all_val_label6"
-        Me.maininc_chi_edu_all_val_label6.Size = New System.Drawing.Size(80, 12)
-        Me.maininc_chi_edu_all_val_label6.TabIndex = 13
-        '
-        'maininc_chi_edu_ele_school_val6
-        '
-        Me.maininc_chi_edu_ele_school_val6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_6BindingSource, "ele_school_val", True))
-        Me.maininc_chi_edu_ele_school_val6.Location = New System.Drawing.Point(180, 19)
-        Me.maininc_chi_edu_ele_school_val6.Name = "maininc_chi_edu_ele_school_val6"
-        Me.maininc_chi_edu_ele_school_val6.Size = New System.Drawing.Size(58, 19)
-        Me.maininc_chi_edu_ele_school_val6.TabIndex = 14
-        '
-        'maininc_chi_edu_mid_school_val6
-        '
-        Me.maininc_chi_edu_mid_school_val6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_6BindingSource, "mid_school_val", True))
-        Me.maininc_chi_edu_mid_school_val6.Location = New System.Drawing.Point(290, 19)
-        Me.maininc_chi_edu_mid_school_val6.Name = "maininc_chi_edu_mid_school_val6"
-        Me.maininc_chi_edu_mid_school_val6.Size = New System.Drawing.Size(58, 19)
-        Me.maininc_chi_edu_mid_school_val6.TabIndex = 15
-        '
-        'maininc_chi_edu_high_school_val6
-        '
-        Me.maininc_chi_edu_high_school_val6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_6BindingSource, "high_school_val", True))
-        Me.maininc_chi_edu_high_school_val6.Location = New System.Drawing.Point(400, 19)
-        Me.maininc_chi_edu_high_school_val6.Name = "maininc_chi_edu_high_school_val6"
-        Me.maininc_chi_edu_high_school_val6.Size = New System.Drawing.Size(58, 19)
-        Me.maininc_chi_edu_high_school_val6.TabIndex = 16
-        '
-        'maininc_chi_edu_college_school_val6
-        '
-        Me.maininc_chi_edu_college_school_val6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_6BindingSource, "univ_school_val", True))
-        Me.maininc_chi_edu_college_school_val6.Location = New System.Drawing.Point(510, 19)
-        Me.maininc_chi_edu_college_school_val6.Name = "maininc_chi_edu_college_school_val6"
-        Me.maininc_chi_edu_college_school_val6.Size = New System.Drawing.Size(58, 19)
-        Me.maininc_chi_edu_college_school_val6.TabIndex = 17
-        '
-        'maininc_chi_edu_school_test_val_btn6
-        '
-        Me.maininc_chi_edu_school_test_val_btn6.Location = New System.Drawing.Point(620, 17)
-        Me.maininc_chi_edu_school_test_val_btn6.Name = "maininc_chi_edu_school_test_val_btn6"
-        Me.maininc_chi_edu_school_test_val_btn6.Size = New System.Drawing.Size(100, 23)
-        Me.maininc_chi_edu_school_test_val_btn6.TabIndex = 18
-        Me.maininc_chi_edu_school_test_val_btn6.Text = "教育費参考資料"
-        Me.maininc_chi_edu_school_test_val_btn6.UseVisualStyleBackColor = True
-        '
-        'maininc_chi_edu_school_type_panel6
-        '
-        Me.maininc_chi_edu_school_type_panel6.Controls.Add(Me.maininc_chi_edu_area_mno6)
-        Me.maininc_chi_edu_school_type_panel6.Controls.Add(Me.maininc_chi_edu_area_label6)
-        Me.maininc_chi_edu_school_type_panel6.Controls.Add(Me.maininc_chi_edu_study_mno6)
-        Me.maininc_chi_edu_school_type_panel6.Controls.Add(Me.maininc_chi_edu_colleges_label6)
-        Me.maininc_chi_edu_school_type_panel6.Controls.Add(Me.maininc_chi_edu_college_mno6)
-        Me.maininc_chi_edu_school_type_panel6.Controls.Add(Me.maininc_chi_edu_high_school_mno6)
-        Me.maininc_chi_edu_school_type_panel6.Controls.Add(Me.maininc_chi_edu_mid_school_mno6)
-        Me.maininc_chi_edu_school_type_panel6.Controls.Add(Me.maininc_chi_edu_ele_school_mno6)
-        Me.maininc_chi_edu_school_type_panel6.Controls.Add(Me.maininc_chi_edu_kind_school_mno6)
-        Me.maininc_chi_edu_school_type_panel6.Controls.Add(Me.maininc_chi_edu_school_type_label6)
-        Me.maininc_chi_edu_school_type_panel6.Controls.Add(Me.maininc_chi_edu_college_label6)
-        Me.maininc_chi_edu_school_type_panel6.Controls.Add(Me.maininc_chi_edu_high_school_label6)
-        Me.maininc_chi_edu_school_type_panel6.Controls.Add(Me.maininc_chi_edu_mid_school_label6)
-        Me.maininc_chi_edu_school_type_panel6.Controls.Add(Me.maininc_chi_edu_ele_school_label6)
-        Me.maininc_chi_edu_school_type_panel6.Controls.Add(Me.maininc_chi_edu_kind_school_label6)
-        Me.maininc_chi_edu_school_type_panel6.Location = New System.Drawing.Point(3, 26)
-        Me.maininc_chi_edu_school_type_panel6.Name = "maininc_chi_edu_school_type_panel6"
-        Me.maininc_chi_edu_school_type_panel6.Size = New System.Drawing.Size(941, 46)
-        Me.maininc_chi_edu_school_type_panel6.TabIndex = 10
-        '
-        'maininc_chi_edu_area_mno6
-        '
-        Me.maininc_chi_edu_area_mno6.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_6BindingSource, "area_mno", True))
-        Me.maininc_chi_edu_area_mno6.DataSource = Me.Areamst53BindingSource
-        Me.maininc_chi_edu_area_mno6.DisplayMember = "area_name"
-        Me.maininc_chi_edu_area_mno6.FormattingEnabled = True
-        Me.maininc_chi_edu_area_mno6.Location = New System.Drawing.Point(730, 19)
-        Me.maininc_chi_edu_area_mno6.Name = "maininc_chi_edu_area_mno6"
-        Me.maininc_chi_edu_area_mno6.Size = New System.Drawing.Size(100, 20)
-        Me.maininc_chi_edu_area_mno6.TabIndex = 0
-        Me.maininc_chi_edu_area_mno6.ValueMember = "area_name"
-        '
-        'maininc_chi_edu_area_label6
-        '
-        Me.maininc_chi_edu_area_label6.AutoSize = True
-        Me.maininc_chi_edu_area_label6.Location = New System.Drawing.Point(730, 3)
-        Me.maininc_chi_edu_area_label6.Name = "maininc_chi_edu_area_label6"
-        Me.maininc_chi_edu_area_label6.Size = New System.Drawing.Size(100, 12)
-        Me.maininc_chi_edu_area_label6.TabIndex = 1
-        Me.maininc_chi_edu_area_label6.Text = "住まい"
-        '
-        'maininc_chi_edu_study_mno6
-        '
-        Me.maininc_chi_edu_study_mno6.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_6BindingSource, "study_mno", True))
-        Me.maininc_chi_edu_study_mno6.DataSource = Me.Studymst53BindingSource
-        Me.maininc_chi_edu_study_mno6.DisplayMember = "study_name"
-        Me.maininc_chi_edu_study_mno6.FormattingEnabled = True
-        Me.maininc_chi_edu_study_mno6.Location = New System.Drawing.Point(620, 19)
-        Me.maininc_chi_edu_study_mno6.Name = "maininc_chi_edu_study_mno6"
-        Me.maininc_chi_edu_study_mno6.Size = New System.Drawing.Size(100, 20)
-        Me.maininc_chi_edu_study_mno6.TabIndex = 2
-        Me.maininc_chi_edu_study_mno6.ValueMember = "study_name"
-        '
-        'maininc_chi_edu_colleges_label6
-        '
-        Me.maininc_chi_edu_colleges_label6.AutoSize = True
-        Me.maininc_chi_edu_colleges_label6.Location = New System.Drawing.Point(620, 3)
-        Me.maininc_chi_edu_colleges_label6.Name = "maininc_chi_edu_colleges_label6"
-        Me.maininc_chi_edu_colleges_label6.Size = New System.Drawing.Size(100, 12)
-        Me.maininc_chi_edu_colleges_label6.TabIndex = 3
-        Me.maininc_chi_edu_colleges_label6.Text = "学部"
-        '
-        'maininc_chi_edu_college_mno6
-        '
-        Me.maininc_chi_edu_college_mno6.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_6BindingSource, "collenge_mno", True))
-        Me.maininc_chi_edu_college_mno6.DataSource = Me.Collengemst53BindingSource
-        Me.maininc_chi_edu_college_mno6.DisplayMember = "collenge_name"
-        Me.maininc_chi_edu_college_mno6.FormattingEnabled = True
-        Me.maininc_chi_edu_college_mno6.Location = New System.Drawing.Point(510, 19)
-        Me.maininc_chi_edu_college_mno6.Name = "maininc_chi_edu_college_mno6"
-        Me.maininc_chi_edu_college_mno6.Size = New System.Drawing.Size(100, 20)
-        Me.maininc_chi_edu_college_mno6.TabIndex = 4
-        Me.maininc_chi_edu_college_mno6.ValueMember = "collenge_name"
-        '
-        'maininc_chi_edu_high_school_mno6
-        '
-        Me.maininc_chi_edu_high_school_mno6.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_6BindingSource, "high_school_mno", True))
-        Me.maininc_chi_edu_high_school_mno6.DataSource = Me.Schoolmstmi5BindingSource
-        Me.maininc_chi_edu_high_school_mno6.DisplayMember = "school_name"
-        Me.maininc_chi_edu_high_school_mno6.FormattingEnabled = True
-        Me.maininc_chi_edu_high_school_mno6.Location = New System.Drawing.Point(400, 19)
-        Me.maininc_chi_edu_high_school_mno6.Name = "maininc_chi_edu_high_school_mno6"
-        Me.maininc_chi_edu_high_school_mno6.Size = New System.Drawing.Size(100, 20)
-        Me.maininc_chi_edu_high_school_mno6.TabIndex = 5
-        Me.maininc_chi_edu_high_school_mno6.ValueMember = "school_name"
-        '
-        'maininc_chi_edu_mid_school_mno6
-        '
-        Me.maininc_chi_edu_mid_school_mno6.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_6BindingSource, "mid_school_mno", True))
-        Me.maininc_chi_edu_mid_school_mno6.DataSource = Me.Schoolmstmi51BindingSource
-        Me.maininc_chi_edu_mid_school_mno6.DisplayMember = "school_name"
-        Me.maininc_chi_edu_mid_school_mno6.FormattingEnabled = True
-        Me.maininc_chi_edu_mid_school_mno6.Location = New System.Drawing.Point(290, 19)
-        Me.maininc_chi_edu_mid_school_mno6.Name = "maininc_chi_edu_mid_school_mno6"
-        Me.maininc_chi_edu_mid_school_mno6.Size = New System.Drawing.Size(100, 20)
-        Me.maininc_chi_edu_mid_school_mno6.TabIndex = 6
-        Me.maininc_chi_edu_mid_school_mno6.ValueMember = "school_name"
-        '
-        'maininc_chi_edu_ele_school_mno6
-        '
-        Me.maininc_chi_edu_ele_school_mno6.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_6BindingSource, "ele_school_mno", True))
-        Me.maininc_chi_edu_ele_school_mno6.DataSource = Me.Schoolmstmi52BindingSource
-        Me.maininc_chi_edu_ele_school_mno6.DisplayMember = "school_name"
-        Me.maininc_chi_edu_ele_school_mno6.FormattingEnabled = True
-        Me.maininc_chi_edu_ele_school_mno6.Location = New System.Drawing.Point(180, 19)
-        Me.maininc_chi_edu_ele_school_mno6.Name = "maininc_chi_edu_ele_school_mno6"
-        Me.maininc_chi_edu_ele_school_mno6.Size = New System.Drawing.Size(100, 20)
-        Me.maininc_chi_edu_ele_school_mno6.TabIndex = 7
-        Me.maininc_chi_edu_ele_school_mno6.ValueMember = "school_name"
-        '
-        'maininc_chi_edu_kind_school_mno6
-        '
-        Me.maininc_chi_edu_kind_school_mno6.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_6BindingSource, "kind_school_mno", True))
-        Me.maininc_chi_edu_kind_school_mno6.DataSource = Me.Schoolmstmi53BindingSource
-        Me.maininc_chi_edu_kind_school_mno6.DisplayMember = "school_name"
-        Me.maininc_chi_edu_kind_school_mno6.FormattingEnabled = True
-        Me.maininc_chi_edu_kind_school_mno6.Location = New System.Drawing.Point(70, 19)
-        Me.maininc_chi_edu_kind_school_mno6.Name = "maininc_chi_edu_kind_school_mno6"
-        Me.maininc_chi_edu_kind_school_mno6.Size = New System.Drawing.Size(100, 20)
-        Me.maininc_chi_edu_kind_school_mno6.TabIndex = 8
-        Me.maininc_chi_edu_kind_school_mno6.ValueMember = "school_name"
-        '
-        'maininc_chi_edu_school_type_label6
-        '
-        Me.maininc_chi_edu_school_type_label6.AutoSize = True
-        Me.maininc_chi_edu_school_type_label6.Location = New System.Drawing.Point(5, 24)
-        Me.maininc_chi_edu_school_type_label6.Name = "maininc_chi_edu_school_type_label6"
-        Me.maininc_chi_edu_school_type_label6.Size = New System.Drawing.Size(60, 12)
-        Me.maininc_chi_edu_school_type_label6.TabIndex = 9
-        Me.maininc_chi_edu_school_type_label6.Text = "学校種別"
-        '
-        'maininc_chi_edu_college_label6
-        '
-        Me.maininc_chi_edu_college_label6.AutoSize = True
-        Me.maininc_chi_edu_college_label6.Location = New System.Drawing.Point(510, 3)
-        Me.maininc_chi_edu_college_label6.Name = "maininc_chi_edu_college_label6"
-        Me.maininc_chi_edu_college_label6.Size = New System.Drawing.Size(100, 12)
-        Me.maininc_chi_edu_college_label6.TabIndex = 10
-        Me.maininc_chi_edu_college_label6.Text = "大学"
-        '
-        'maininc_chi_edu_high_school_label6
-        '
-        Me.maininc_chi_edu_high_school_label6.AutoSize = True
-        Me.maininc_chi_edu_high_school_label6.Location = New System.Drawing.Point(400, 3)
-        Me.maininc_chi_edu_high_school_label6.Name = "maininc_chi_edu_high_school_label6"
-        Me.maininc_chi_edu_high_school_label6.Size = New System.Drawing.Size(100, 12)
-        Me.maininc_chi_edu_high_school_label6.TabIndex = 11
-        Me.maininc_chi_edu_high_school_label6.Text = "高校"
-        '
-        'maininc_chi_edu_mid_school_label6
-        '
-        Me.maininc_chi_edu_mid_school_label6.AutoSize = True
-        Me.maininc_chi_edu_mid_school_label6.Location = New System.Drawing.Point(290, 3)
-        Me.maininc_chi_edu_mid_school_label6.Name = "maininc_chi_edu_mid_school_label6"
-        Me.maininc_chi_edu_mid_school_label6.Size = New System.Drawing.Size(100, 12)
-        Me.maininc_chi_edu_mid_school_label6.TabIndex = 12
-        Me.maininc_chi_edu_mid_school_label6.Text = "中学校"
-        '
-        'maininc_chi_edu_ele_school_label6
-        '
-        Me.maininc_chi_edu_ele_school_label6.AutoSize = True
-        Me.maininc_chi_edu_ele_school_label6.Location = New System.Drawing.Point(180, 3)
-        Me.maininc_chi_edu_ele_school_label6.Name = "maininc_chi_edu_ele_school_label6"
-        Me.maininc_chi_edu_ele_school_label6.Size = New System.Drawing.Size(100, 12)
-        Me.maininc_chi_edu_ele_school_label6.TabIndex = 13
-        Me.maininc_chi_edu_ele_school_label6.Text = "小学校"
-        '
-        'maininc_chi_edu_kind_school_label6
-        '
-        Me.maininc_chi_edu_kind_school_label6.AutoSize = True
-        Me.maininc_chi_edu_kind_school_label6.Location = New System.Drawing.Point(70, 3)
-        Me.maininc_chi_edu_kind_school_label6.Name = "maininc_chi_edu_kind_school_label6"
-        Me.maininc_chi_edu_kind_school_label6.Size = New System.Drawing.Size(100, 12)
-        Me.maininc_chi_edu_kind_school_label6.TabIndex = 14
-        Me.maininc_chi_edu_kind_school_label6.Text = "幼稚園"
-        '
-        'maininc_chi_edu_all_val_panel6
-        '
-        Me.maininc_chi_edu_all_val_panel6.Controls.Add(Me.maininc_chi_edu_all_vals_label6)
-        Me.maininc_chi_edu_all_val_panel6.Controls.Add(Me.maininc_chi_edu_all_upval_label6)
-        Me.maininc_chi_edu_all_val_panel6.Location = New System.Drawing.Point(851, 74)
-        Me.maininc_chi_edu_all_val_panel6.Name = "maininc_chi_edu_all_val_panel6"
-        Me.maininc_chi_edu_all_val_panel6.Size = New System.Drawing.Size(91, 46)
-        Me.maininc_chi_edu_all_val_panel6.TabIndex = 11
-        '
-        'maininc_chi_edu_all_vals_label6
-        '
-        Me.maininc_chi_edu_all_vals_label6.AutoSize = True
-        Me.maininc_chi_edu_all_vals_label6.Location = New System.Drawing.Point(3, 3)
-        Me.maininc_chi_edu_all_vals_label6.Name = "maininc_chi_edu_all_vals_label6"
-        Me.maininc_chi_edu_all_vals_label6.Size = New System.Drawing.Size(60, 12)
-        Me.maininc_chi_edu_all_vals_label6.TabIndex = 0
-        Me.maininc_chi_edu_all_vals_label6.Text = "合計金額"
-        '
-        'maininc_chi_edu_all_upval_label6
-        '
-        Me.maininc_chi_edu_all_upval_label6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_6BindingSource, "upall_val", True))
-        Me.maininc_chi_edu_all_upval_label6.Location = New System.Drawing.Point(3, 30)
-        Me.maininc_chi_edu_all_upval_label6.Name = "maininc_chi_edu_all_upval_label6"
-        Me.maininc_chi_edu_all_upval_label6.Size = New System.Drawing.Size(80, 12)
-        Me.maininc_chi_edu_all_upval_label6.TabIndex = 1
-        '
-        'maininc_chi_edu5
-        '
-        Me.maininc_chi_edu5.Controls.Add(Me.maininc_chi_edu_grade_label5)
-        Me.maininc_chi_edu5.Controls.Add(Me.maininc_chi_edu_year_label5)
-        Me.maininc_chi_edu5.Controls.Add(Me.maininc_chi_edu_year_text5)
-        Me.maininc_chi_edu5.Controls.Add(Me.maininc_chi_edu_status_label5)
-        Me.maininc_chi_edu5.Controls.Add(Me.maininc_chi_edu_status_combo5)
-        Me.maininc_chi_edu5.Controls.Add(Me.maininc_chi_edu_fs_age_label5)
-        Me.maininc_chi_edu5.Controls.Add(Me.maininc_chi_edu_age_label5)
-        Me.maininc_chi_edu5.Controls.Add(Me.maininc_chi_edu_fsno_label5)
-        Me.maininc_chi_edu5.Controls.Add(Me.maininc_chi_edu_fsno_text5)
-        Me.maininc_chi_edu5.Controls.Add(Me.maininc_chi_edu_school_val_panel5)
-        Me.maininc_chi_edu5.Controls.Add(Me.maininc_chi_edu_school_type_panel5)
-        Me.maininc_chi_edu5.Controls.Add(Me.maininc_chi_edu_all_val_panel5)
-        Me.maininc_chi_edu5.Location = New System.Drawing.Point(6, 422)
-        Me.maininc_chi_edu5.Name = "maininc_chi_edu5"
-        Me.maininc_chi_edu5.Size = New System.Drawing.Size(951, 124)
-        Me.maininc_chi_edu5.TabIndex = 5
-        '
-        'maininc_chi_edu_grade_label5
-        '
-        Me.maininc_chi_edu_grade_label5.AutoSize = True
-        Me.maininc_chi_edu_grade_label5.Location = New System.Drawing.Point(413, 8)
-        Me.maininc_chi_edu_grade_label5.Name = "maininc_chi_edu_grade_label5"
-        Me.maininc_chi_edu_grade_label5.Size = New System.Drawing.Size(30, 12)
-        Me.maininc_chi_edu_grade_label5.TabIndex = 0
-        Me.maininc_chi_edu_grade_label5.Text = "年生"
-        '
-        'maininc_chi_edu_year_label5
-        '
-        Me.maininc_chi_edu_year_label5.AutoSize = True
-        Me.maininc_chi_edu_year_label5.Location = New System.Drawing.Point(351, 8)
-        Me.maininc_chi_edu_year_label5.Name = "maininc_chi_edu_year_label5"
-        Me.maininc_chi_edu_year_label5.Size = New System.Drawing.Size(30, 12)
-        Me.maininc_chi_edu_year_label5.TabIndex = 1
-        Me.maininc_chi_edu_year_label5.Text = "学年"
-        '
-        'maininc_chi_edu_year_text5
-        '
-        Me.maininc_chi_edu_year_text5.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_5BindingSource, "sch_status_grade", True))
-        Me.maininc_chi_edu_year_text5.Location = New System.Drawing.Point(387, 8)
-        Me.maininc_chi_edu_year_text5.Name = "maininc_chi_edu_year_text5"
-        Me.maininc_chi_edu_year_text5.Size = New System.Drawing.Size(20, 12)
-        Me.maininc_chi_edu_year_text5.TabIndex = 2
-        '
-        'maininc_chi_edu_status_label5
-        '
-        Me.maininc_chi_edu_status_label5.AutoSize = True
-        Me.maininc_chi_edu_status_label5.Location = New System.Drawing.Point(229, 8)
-        Me.maininc_chi_edu_status_label5.Name = "maininc_chi_edu_status_label5"
-        Me.maininc_chi_edu_status_label5.Size = New System.Drawing.Size(50, 12)
-        Me.maininc_chi_edu_status_label5.TabIndex = 3
-        Me.maininc_chi_edu_status_label5.Text = "就学状況"
-        '
-        'maininc_chi_edu_status_combo5
-        '
-        Me.maininc_chi_edu_status_combo5.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_5BindingSource, "sch_status_mno", True))
-        Me.maininc_chi_edu_status_combo5.Location = New System.Drawing.Point(285, 8)
-        Me.maininc_chi_edu_status_combo5.Name = "maininc_chi_edu_status_combo5"
-        Me.maininc_chi_edu_status_combo5.Size = New System.Drawing.Size(60, 12)
-        Me.maininc_chi_edu_status_combo5.TabIndex = 4
-        '
-        'maininc_chi_edu_fs_age_label5
-        '
-        Me.maininc_chi_edu_fs_age_label5.AutoSize = True
-        Me.maininc_chi_edu_fs_age_label5.Location = New System.Drawing.Point(183, 8)
-        Me.maininc_chi_edu_fs_age_label5.Name = "maininc_chi_edu_fs_age_label5"
-        Me.maininc_chi_edu_fs_age_label5.Size = New System.Drawing.Size(40, 12)
-        Me.maininc_chi_edu_fs_age_label5.TabIndex = 5
-        '
-        'maininc_chi_edu_age_label5
-        '
-        Me.maininc_chi_edu_age_label5.AutoSize = True
-        Me.maininc_chi_edu_age_label5.Location = New System.Drawing.Point(147, 8)
-        Me.maininc_chi_edu_age_label5.Name = "maininc_chi_edu_age_label5"
-        Me.maininc_chi_edu_age_label5.Size = New System.Drawing.Size(30, 12)
-        Me.maininc_chi_edu_age_label5.TabIndex = 6
-        Me.maininc_chi_edu_age_label5.Text = "年齢"
-        '
-        'maininc_chi_edu_fsno_label5
-        '
-        Me.maininc_chi_edu_fsno_label5.AutoSize = True
-        Me.maininc_chi_edu_fsno_label5.Location = New System.Drawing.Point(5, 8)
-        Me.maininc_chi_edu_fsno_label5.Name = "maininc_chi_edu_fsno_label5"
-        Me.maininc_chi_edu_fsno_label5.Size = New System.Drawing.Size(40, 12)
-        Me.maininc_chi_edu_fsno_label5.TabIndex = 7
-        Me.maininc_chi_edu_fsno_label5.Text = "お子様"
-        '
-        'maininc_chi_edu_fsno_text5
-        '
-        Me.maininc_chi_edu_fsno_text5.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_5BindingSource, "child_edu_fs_no", True))
-        Me.maininc_chi_edu_fsno_text5.Location = New System.Drawing.Point(51, 8)
-        Me.maininc_chi_edu_fsno_text5.Name = "maininc_chi_edu_fsno_text5"
-        Me.maininc_chi_edu_fsno_text5.Size = New System.Drawing.Size(90, 12)
-        Me.maininc_chi_edu_fsno_text5.TabIndex = 8
-        '
-        'maininc_chi_edu_school_val_panel5
-        '
-        Me.maininc_chi_edu_school_val_panel5.Controls.Add(Me.maininc_chi_edu_kind_school_val5)
-        Me.maininc_chi_edu_school_val_panel5.Controls.Add(Me.maininc_chi_edu_colleges_val_label5)
-        Me.maininc_chi_edu_school_val_panel5.Controls.Add(Me.maininc_chi_edu_college_val_det_btn5)
-        Me.maininc_chi_edu_school_val_panel5.Controls.Add(Me.maininc_chi_edu_college_val_label5)
-        Me.maininc_chi_edu_school_val_panel5.Controls.Add(Me.maininc_chi_edu_high_val_det_btn5)
-        Me.maininc_chi_edu_school_val_panel5.Controls.Add(Me.maininc_chi_edu_high_val_label5)
-        Me.maininc_chi_edu_school_val_panel5.Controls.Add(Me.maininc_chi_edu_mid_val_det_btn5)
-        Me.maininc_chi_edu_school_val_panel5.Controls.Add(Me.maininc_chi_edu_mid_val_label5)
-        Me.maininc_chi_edu_school_val_panel5.Controls.Add(Me.maininc_chi_edu_ele_val_det_btn5)
-        Me.maininc_chi_edu_school_val_panel5.Controls.Add(Me.maininc_chi_edu_ele_val_label5)
-        Me.maininc_chi_edu_school_val_panel5.Controls.Add(Me.maininc_chi_edu_kind_val_det_btn5)
-        Me.maininc_chi_edu_school_val_panel5.Controls.Add(Me.maininc_chi_edu_kind_val_label5)
-        Me.maininc_chi_edu_school_val_panel5.Controls.Add(Me.maininc_chi_edu_school_val_label5)
-        Me.maininc_chi_edu_school_val_panel5.Controls.Add(Me.maininc_chi_edu_all_val_label5)
-        Me.maininc_chi_edu_school_val_panel5.Controls.Add(Me.maininc_chi_edu_ele_school_val5)
-        Me.maininc_chi_edu_school_val_panel5.Controls.Add(Me.maininc_chi_edu_mid_school_val5)
-        Me.maininc_chi_edu_school_val_panel5.Controls.Add(Me.maininc_chi_edu_high_school_val5)
-        Me.maininc_chi_edu_school_val_panel5.Controls.Add(Me.maininc_chi_edu_college_school_val5)
-        Me.maininc_chi_edu_school_val_panel5.Controls.Add(Me.maininc_chi_edu_school_test_val_btn5)
-        Me.maininc_chi_edu_school_val_panel5.Location = New System.Drawing.Point(3, 74)
-        Me.maininc_chi_edu_school_val_panel5.Name = "maininc_chi_edu_school_val_panel5"
-        Me.maininc_chi_edu_school_val_panel5.Size = New System.Drawing.Size(845, 46)
-        Me.maininc_chi_edu_school_val_panel5.TabIndex = 9
-        '
-        'maininc_chi_edu_kind_school_val5
-        '
-        Me.maininc_chi_edu_kind_school_val5.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_5BindingSource, "kind_school_val", True))
-        Me.maininc_chi_edu_kind_school_val5.Location = New System.Drawing.Point(70, 19)
-        Me.maininc_chi_edu_kind_school_val5.Name = "maininc_chi_edu_kind_school_val5"
-        Me.maininc_chi_edu_kind_school_val5.Size = New System.Drawing.Size(58, 19)
-        Me.maininc_chi_edu_kind_school_val5.TabIndex = 0
-        '
-        'maininc_chi_edu_colleges_val_label5
-        '
-        Me.maininc_chi_edu_colleges_val_label5.AutoSize = True
-        Me.maininc_chi_edu_colleges_val_label5.Location = New System.Drawing.Point(620, 3)
-        Me.maininc_chi_edu_colleges_val_label5.Name = "maininc_chi_edu_colleges_val_label5"
-        Me.maininc_chi_edu_colleges_val_label5.Size = New System.Drawing.Size(100, 12)
-        Me.maininc_chi_edu_colleges_val_label5.TabIndex = 1
-        Me.maininc_chi_edu_colleges_val_label5.Text = "大学等"
-        '
-        'maininc_chi_edu_college_val_det_btn5
-        '
-        Me.maininc_chi_edu_college_val_det_btn5.Location = New System.Drawing.Point(570, 18)
-        Me.maininc_chi_edu_college_val_det_btn5.Name = "maininc_chi_edu_college_val_det_btn5"
-        Me.maininc_chi_edu_college_val_det_btn5.Size = New System.Drawing.Size(40, 21)
-        Me.maininc_chi_edu_college_val_det_btn5.TabIndex = 2
-        Me.maininc_chi_edu_college_val_det_btn5.Text = "詳細"
-        Me.maininc_chi_edu_college_val_det_btn5.UseVisualStyleBackColor = True
-        '
-        'maininc_chi_edu_college_val_label5
-        '
-        Me.maininc_chi_edu_college_val_label5.AutoSize = True
-        Me.maininc_chi_edu_college_val_label5.Location = New System.Drawing.Point(510, 3)
-        Me.maininc_chi_edu_college_val_label5.Name = "maininc_chi_edu_college_val_label5"
-        Me.maininc_chi_edu_college_val_label5.Size = New System.Drawing.Size(100, 12)
-        Me.maininc_chi_edu_college_val_label5.TabIndex = 3
-        Me.maininc_chi_edu_college_val_label5.Text = "大学"
-        '
-        'maininc_chi_edu_high_val_det_btn5
-        '
-        Me.maininc_chi_edu_high_val_det_btn5.Location = New System.Drawing.Point(460, 18)
-        Me.maininc_chi_edu_high_val_det_btn5.Name = "maininc_chi_edu_high_val_det_btn5"
-        Me.maininc_chi_edu_high_val_det_btn5.Size = New System.Drawing.Size(40, 21)
-        Me.maininc_chi_edu_high_val_det_btn5.TabIndex = 4
-        Me.maininc_chi_edu_high_val_det_btn5.Text = "詳細"
-        Me.maininc_chi_edu_high_val_det_btn5.UseVisualStyleBackColor = True
-        '
-        'maininc_chi_edu_high_val_label5
-        '
-        Me.maininc_chi_edu_high_val_label5.AutoSize = True
-        Me.maininc_chi_edu_high_val_label5.Location = New System.Drawing.Point(400, 3)
-        Me.maininc_chi_edu_high_val_label5.Name = "maininc_chi_edu_high_val_label5"
-        Me.maininc_chi_edu_high_val_label5.Size = New System.Drawing.Size(100, 12)
-        Me.maininc_chi_edu_high_val_label5.TabIndex = 5
-        Me.maininc_chi_edu_high_val_label5.Text = "高校"
-        '
-        'maininc_chi_edu_mid_val_det_btn5
-        '
-        Me.maininc_chi_edu_mid_val_det_btn5.Location = New System.Drawing.Point(350, 18)
-        Me.maininc_chi_edu_mid_val_det_btn5.Name = "maininc_chi_edu_mid_val_det_btn5"
-        Me.maininc_chi_edu_mid_val_det_btn5.Size = New System.Drawing.Size(40, 21)
-        Me.maininc_chi_edu_mid_val_det_btn5.TabIndex = 6
-        Me.maininc_chi_edu_mid_val_det_btn5.Text = "詳細"
-        Me.maininc_chi_edu_mid_val_det_btn5.UseVisualStyleBackColor = True
-        '
-        'maininc_chi_edu_mid_val_label5
-        '
-        Me.maininc_chi_edu_mid_val_label5.AutoSize = True
-        Me.maininc_chi_edu_mid_val_label5.Location = New System.Drawing.Point(290, 3)
-        Me.maininc_chi_edu_mid_val_label5.Name = "maininc_chi_edu_mid_val_label5"
-        Me.maininc_chi_edu_mid_val_label5.Size = New System.Drawing.Size(100, 12)
-        Me.maininc_chi_edu_mid_val_label5.TabIndex = 7
-        Me.maininc_chi_edu_mid_val_label5.Text = "中学校"
-        '
-        'maininc_chi_edu_ele_val_det_btn5
-        '
-        Me.maininc_chi_edu_ele_val_det_btn5.Location = New System.Drawing.Point(240, 18)
-        Me.maininc_chi_edu_ele_val_det_btn5.Name = "maininc_chi_edu_ele_val_det_btn5"
-        Me.maininc_chi_edu_ele_val_det_btn5.Size = New System.Drawing.Size(40, 21)
-        Me.maininc_chi_edu_ele_val_det_btn5.TabIndex = 8
-        Me.maininc_chi_edu_ele_val_det_btn5.Text = "詳細"
-        Me.maininc_chi_edu_ele_val_det_btn5.UseVisualStyleBackColor = True
-        '
-        'maininc_chi_edu_ele_val_label5
-        '
-        Me.maininc_chi_edu_ele_val_label5.AutoSize = True
-        Me.maininc_chi_edu_ele_val_label5.Location = New System.Drawing.Point(180, 3)
-        Me.maininc_chi_edu_ele_val_label5.Name = "maininc_chi_edu_ele_val_label5"
-        Me.maininc_chi_edu_ele_val_label5.Size = New System.Drawing.Size(100, 12)
-        Me.maininc_chi_edu_ele_val_label5.TabIndex = 9
-        Me.maininc_chi_edu_ele_val_label5.Text = "小学校"
-        '
-        'maininc_chi_edu_kind_val_det_btn5
-        '
-        Me.maininc_chi_edu_kind_val_det_btn5.Location = New System.Drawing.Point(130, 18)
-        Me.maininc_chi_edu_kind_val_det_btn5.Name = "maininc_chi_edu_kind_val_det_btn5"
-        Me.maininc_chi_edu_kind_val_det_btn5.Size = New System.Drawing.Size(40, 21)
-        Me.maininc_chi_edu_kind_val_det_btn5.TabIndex = 10
-        Me.maininc_chi_edu_kind_val_det_btn5.Text = "詳細"
-        Me.maininc_chi_edu_kind_val_det_btn5.UseVisualStyleBackColor = True
-        '
-        'maininc_chi_edu_kind_val_label5
-        '
-        Me.maininc_chi_edu_kind_val_label5.AutoSize = True
-        Me.maininc_chi_edu_kind_val_label5.Location = New System.Drawing.Point(70, 3)
-        Me.maininc_chi_edu_kind_val_label5.Name = "maininc_chi_edu_kind_val_label5"
-        Me.maininc_chi_edu_kind_val_label5.Size = New System.Drawing.Size(100, 12)
-        Me.maininc_chi_edu_kind_val_label5.TabIndex = 11
-        Me.maininc_chi_edu_kind_val_label5.Text = "幼稚園"
-        '
-        'maininc_chi_edu_school_val_label5
-        '
-        Me.maininc_chi_edu_school_val_label5.AutoSize = True
-        Me.maininc_chi_edu_school_val_label5.Location = New System.Drawing.Point(5, 24)
-        Me.maininc_chi_edu_school_val_label5.Name = "maininc_chi_edu_school_val_label5"
-        Me.maininc_chi_edu_school_val_label5.Size = New System.Drawing.Size(60, 12)
-        Me.maininc_chi_edu_school_val_label5.TabIndex = 12
-        Me.maininc_chi_edu_school_val_label5.Text = "教育費"
-        '
-        'maininc_chi_edu_all_val_label5
-        '
-        Me.maininc_chi_edu_all_val_label5.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_5BindingSource, "all_val", True))
-        Me.maininc_chi_edu_all_val_label5.Location = New System.Drawing.Point(3, 17)
-        Me.maininc_chi_edu_all_val_label5.Name = "maininc_chi_edu_all_val_label5"
-        Me.maininc_chi_edu_all_val_label5.Size = New System.Drawing.Size(80, 12)
-        Me.maininc_chi_edu_all_val_label5.TabIndex = 13
-        '
-        'maininc_chi_edu_ele_school_val5
-        '
-        Me.maininc_chi_edu_ele_school_val5.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_5BindingSource, "ele_school_val", True))
-        Me.maininc_chi_edu_ele_school_val5.Location = New System.Drawing.Point(180, 19)
-        Me.maininc_chi_edu_ele_school_val5.Name = "maininc_chi_edu_ele_school_val5"
-        Me.maininc_chi_edu_ele_school_val5.Size = New System.Drawing.Size(58, 19)
-        Me.maininc_chi_edu_ele_school_val5.TabIndex = 14
-        '
-        'maininc_chi_edu_mid_school_val5
-        '
-        Me.maininc_chi_edu_mid_school_val5.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_5BindingSource, "mid_school_val", True))
-        Me.maininc_chi_edu_mid_school_val5.Location = New System.Drawing.Point(290, 19)
-        Me.maininc_chi_edu_mid_school_val5.Name = "maininc_chi_edu_mid_school_val5"
-        Me.maininc_chi_edu_mid_school_val5.Size = New System.Drawing.Size(58, 19)
-        Me.maininc_chi_edu_mid_school_val5.TabIndex = 15
-        '
-        'maininc_chi_edu_high_school_val5
-        '
-        Me.maininc_chi_edu_high_school_val5.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_5BindingSource, "high_school_val", True))
-        Me.maininc_chi_edu_high_school_val5.Location = New System.Drawing.Point(400, 19)
-        Me.maininc_chi_edu_high_school_val5.Name = "maininc_chi_edu_high_school_val5"
-        Me.maininc_chi_edu_high_school_val5.Size = New System.Drawing.Size(58, 19)
-        Me.maininc_chi_edu_high_school_val5.TabIndex = 16
-        '
-        'maininc_chi_edu_college_school_val5
-        '
-        Me.maininc_chi_edu_college_school_val5.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_5BindingSource, "univ_school_val", True))
-        Me.maininc_chi_edu_college_school_val5.Location = New System.Drawing.Point(510, 19)
-        Me.maininc_chi_edu_college_school_val5.Name = "maininc_chi_edu_college_school_val5"
-        Me.maininc_chi_edu_college_school_val5.Size = New System.Drawing.Size(58, 19)
-        Me.maininc_chi_edu_college_school_val5.TabIndex = 17
-        '
-        'maininc_chi_edu_school_test_val_btn5
-        '
-        Me.maininc_chi_edu_school_test_val_btn5.Location = New System.Drawing.Point(620, 17)
-        Me.maininc_chi_edu_school_test_val_btn5.Name = "maininc_chi_edu_school_test_val_btn5"
-        Me.maininc_chi_edu_school_test_val_btn5.Size = New System.Drawing.Size(100, 23)
-        Me.maininc_chi_edu_school_test_val_btn5.TabIndex = 18
-        Me.maininc_chi_edu_school_test_val_btn5.Text = "教育費参考資料"
-        Me.maininc_chi_edu_school_test_val_btn5.UseVisualStyleBackColor = True
-        '
-        'maininc_chi_edu_school_type_panel5
-        '
-        Me.maininc_chi_edu_school_type_panel5.Controls.Add(Me.maininc_chi_edu_area_mno5)
-        Me.maininc_chi_edu_school_type_panel5.Controls.Add(Me.maininc_chi_edu_area_label5)
-        Me.maininc_chi_edu_school_type_panel5.Controls.Add(Me.maininc_chi_edu_study_mno5)
-        Me.maininc_chi_edu_school_type_panel5.Controls.Add(Me.maininc_chi_edu_colleges_label5)
-        Me.maininc_chi_edu_school_type_panel5.Controls.Add(Me.maininc_chi_edu_college_mno5)
-        Me.maininc_chi_edu_school_type_panel5.Controls.Add(Me.maininc_chi_edu_high_school_mno5)
-        Me.maininc_chi_edu_school_type_panel5.Controls.Add(Me.maininc_chi_edu_mid_school_mno5)
-        Me.maininc_chi_edu_school_type_panel5.Controls.Add(Me.maininc_chi_edu_ele_school_mno5)
-        Me.maininc_chi_edu_school_type_panel5.Controls.Add(Me.maininc_chi_edu_kind_school_mno5)
-        Me.maininc_chi_edu_school_type_panel5.Controls.Add(Me.maininc_chi_edu_school_type_label5)
-        Me.maininc_chi_edu_school_type_panel5.Controls.Add(Me.maininc_chi_edu_college_label5)
-        Me.maininc_chi_edu_school_type_panel5.Controls.Add(Me.maininc_chi_edu_high_school_label5)
-        Me.maininc_chi_edu_school_type_panel5.Controls.Add(Me.maininc_chi_edu_mid_school_label5)
-        Me.maininc_chi_edu_school_type_panel5.Controls.Add(Me.maininc_chi_edu_ele_school_label5)
-        Me.maininc_chi_edu_school_type_panel5.Controls.Add(Me.maininc_chi_edu_kind_school_label5)
-        Me.maininc_chi_edu_school_type_panel5.Location = New System.Drawing.Point(3, 26)
-        Me.maininc_chi_edu_school_type_panel5.Name = "maininc_chi_edu_school_type_panel5"
-        Me.maininc_chi_edu_school_type_panel5.Size = New System.Drawing.Size(941, 46)
-        Me.maininc_chi_edu_school_type_panel5.TabIndex = 10
-        '
-        'maininc_chi_edu_area_mno5
-        '
-        Me.maininc_chi_edu_area_mno5.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_5BindingSource, "area_mno", True))
-        Me.maininc_chi_edu_area_mno5.DataSource = Me.Areamst43BindingSource
-        Me.maininc_chi_edu_area_mno5.DisplayMember = "area_name"
-        Me.maininc_chi_edu_area_mno5.FormattingEnabled = True
-        Me.maininc_chi_edu_area_mno5.Location = New System.Drawing.Point(730, 19)
-        Me.maininc_chi_edu_area_mno5.Name = "maininc_chi_edu_area_mno5"
-        Me.maininc_chi_edu_area_mno5.Size = New System.Drawing.Size(100, 20)
-        Me.maininc_chi_edu_area_mno5.TabIndex = 0
-        Me.maininc_chi_edu_area_mno5.ValueMember = "area_name"
-        '
-        'maininc_chi_edu_area_label5
-        '
-        Me.maininc_chi_edu_area_label5.AutoSize = True
-        Me.maininc_chi_edu_area_label5.Location = New System.Drawing.Point(730, 3)
-        Me.maininc_chi_edu_area_label5.Name = "maininc_chi_edu_area_label5"
-        Me.maininc_chi_edu_area_label5.Size = New System.Drawing.Size(100, 12)
-        Me.maininc_chi_edu_area_label5.TabIndex = 1
-        Me.maininc_chi_edu_area_label5.Text = "住まい"
-        '
-        'maininc_chi_edu_study_mno5
-        '
-        Me.maininc_chi_edu_study_mno5.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_5BindingSource, "study_mno", True))
-        Me.maininc_chi_edu_study_mno5.DataSource = Me.Studymst43BindingSource
-        Me.maininc_chi_edu_study_mno5.DisplayMember = "study_name"
-        Me.maininc_chi_edu_study_mno5.FormattingEnabled = True
-        Me.maininc_chi_edu_study_mno5.Location = New System.Drawing.Point(620, 19)
-        Me.maininc_chi_edu_study_mno5.Name = "maininc_chi_edu_study_mno5"
-        Me.maininc_chi_edu_study_mno5.Size = New System.Drawing.Size(100, 20)
-        Me.maininc_chi_edu_study_mno5.TabIndex = 2
-        Me.maininc_chi_edu_study_mno5.ValueMember = "study_name"
-        '
-        'maininc_chi_edu_colleges_label5
-        '
-        Me.maininc_chi_edu_colleges_label5.AutoSize = True
-        Me.maininc_chi_edu_colleges_label5.Location = New System.Drawing.Point(620, 3)
-        Me.maininc_chi_edu_colleges_label5.Name = "maininc_chi_edu_colleges_label5"
-        Me.maininc_chi_edu_colleges_label5.Size = New System.Drawing.Size(100, 12)
-        Me.maininc_chi_edu_colleges_label5.TabIndex = 3
-        Me.maininc_chi_edu_colleges_label5.Text = "学部"
-        '
-        'maininc_chi_edu_college_mno5
-        '
-        Me.maininc_chi_edu_college_mno5.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_5BindingSource, "collenge_mno", True))
-        Me.maininc_chi_edu_college_mno5.DataSource = Me.Collengemst43BindingSource
-        Me.maininc_chi_edu_college_mno5.DisplayMember = "collenge_name"
-        Me.maininc_chi_edu_college_mno5.FormattingEnabled = True
-        Me.maininc_chi_edu_college_mno5.Location = New System.Drawing.Point(510, 19)
-        Me.maininc_chi_edu_college_mno5.Name = "maininc_chi_edu_college_mno5"
-        Me.maininc_chi_edu_college_mno5.Size = New System.Drawing.Size(100, 20)
-        Me.maininc_chi_edu_college_mno5.TabIndex = 4
-        Me.maininc_chi_edu_college_mno5.ValueMember = "collenge_name"
-        '
-        'maininc_chi_edu_high_school_mno5
-        '
-        Me.maininc_chi_edu_high_school_mno5.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_5BindingSource, "high_school_mno", True))
-        Me.maininc_chi_edu_high_school_mno5.DataSource = Me.Schoolmstmi4BindingSource
-        Me.maininc_chi_edu_high_school_mno5.DisplayMember = "school_name"
-        Me.maininc_chi_edu_high_school_mno5.FormattingEnabled = True
-        Me.maininc_chi_edu_high_school_mno5.Location = New System.Drawing.Point(400, 19)
-        Me.maininc_chi_edu_high_school_mno5.Name = "maininc_chi_edu_high_school_mno5"
-        Me.maininc_chi_edu_high_school_mno5.Size = New System.Drawing.Size(100, 20)
-        Me.maininc_chi_edu_high_school_mno5.TabIndex = 5
-        Me.maininc_chi_edu_high_school_mno5.ValueMember = "school_name"
-        '
-        'maininc_chi_edu_mid_school_mno5
-        '
-        Me.maininc_chi_edu_mid_school_mno5.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_5BindingSource, "mid_school_mno", True))
-        Me.maininc_chi_edu_mid_school_mno5.DataSource = Me.Schoolmstmi41BindingSource
-        Me.maininc_chi_edu_mid_school_mno5.DisplayMember = "school_name"
-        Me.maininc_chi_edu_mid_school_mno5.FormattingEnabled = True
-        Me.maininc_chi_edu_mid_school_mno5.Location = New System.Drawing.Point(290, 19)
-        Me.maininc_chi_edu_mid_school_mno5.Name = "maininc_chi_edu_mid_school_mno5"
-        Me.maininc_chi_edu_mid_school_mno5.Size = New System.Drawing.Size(100, 20)
-        Me.maininc_chi_edu_mid_school_mno5.TabIndex = 6
-        Me.maininc_chi_edu_mid_school_mno5.ValueMember = "school_name"
-        '
-        'maininc_chi_edu_ele_school_mno5
-        '
-        Me.maininc_chi_edu_ele_school_mno5.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_5BindingSource, "ele_school_mno", True))
-        Me.maininc_chi_edu_ele_school_mno5.DataSource = Me.Schoolmstmi42BindingSource
-        Me.maininc_chi_edu_ele_school_mno5.DisplayMember = "school_name"
-        Me.maininc_chi_edu_ele_school_mno5.FormattingEnabled = True
-        Me.maininc_chi_edu_ele_school_mno5.Location = New System.Drawing.Point(180, 19)
-        Me.maininc_chi_edu_ele_school_mno5.Name = "maininc_chi_edu_ele_school_mno5"
-        Me.maininc_chi_edu_ele_school_mno5.Size = New System.Drawing.Size(100, 20)
-        Me.maininc_chi_edu_ele_school_mno5.TabIndex = 7
-        Me.maininc_chi_edu_ele_school_mno5.ValueMember = "school_name"
-        '
-        'maininc_chi_edu_kind_school_mno5
-        '
-        Me.maininc_chi_edu_kind_school_mno5.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_5BindingSource, "kind_school_mno", True))
-        Me.maininc_chi_edu_kind_school_mno5.DataSource = Me.Schoolmstmi43BindingSource
-        Me.maininc_chi_edu_kind_school_mno5.DisplayMember = "school_name"
-        Me.maininc_chi_edu_kind_school_mno5.FormattingEnabled = True
-        Me.maininc_chi_edu_kind_school_mno5.Location = New System.Drawing.Point(70, 19)
-        Me.maininc_chi_edu_kind_school_mno5.Name = "maininc_chi_edu_kind_school_mno5"
-        Me.maininc_chi_edu_kind_school_mno5.Size = New System.Drawing.Size(100, 20)
-        Me.maininc_chi_edu_kind_school_mno5.TabIndex = 8
-        Me.maininc_chi_edu_kind_school_mno5.ValueMember = "school_name"
-        '
-        'maininc_chi_edu_school_type_label5
-        '
-        Me.maininc_chi_edu_school_type_label5.AutoSize = True
-        Me.maininc_chi_edu_school_type_label5.Location = New System.Drawing.Point(5, 24)
-        Me.maininc_chi_edu_school_type_label5.Name = "maininc_chi_edu_school_type_label5"
-        Me.maininc_chi_edu_school_type_label5.Size = New System.Drawing.Size(60, 12)
-        Me.maininc_chi_edu_school_type_label5.TabIndex = 9
-        Me.maininc_chi_edu_school_type_label5.Text = "学校種別"
-        '
-        'maininc_chi_edu_college_label5
-        '
-        Me.maininc_chi_edu_college_label5.AutoSize = True
-        Me.maininc_chi_edu_college_label5.Location = New System.Drawing.Point(510, 3)
-        Me.maininc_chi_edu_college_label5.Name = "maininc_chi_edu_college_label5"
-        Me.maininc_chi_edu_college_label5.Size = New System.Drawing.Size(100, 12)
-        Me.maininc_chi_edu_college_label5.TabIndex = 10
-        Me.maininc_chi_edu_college_label5.Text = "大学"
-        '
-        'maininc_chi_edu_high_school_label5
-        '
-        Me.maininc_chi_edu_high_school_label5.AutoSize = True
-        Me.maininc_chi_edu_high_school_label5.Location = New System.Drawing.Point(400, 3)
-        Me.maininc_chi_edu_high_school_label5.Name = "maininc_chi_edu_high_school_label5"
-        Me.maininc_chi_edu_high_school_label5.Size = New System.Drawing.Size(100, 12)
-        Me.maininc_chi_edu_high_school_label5.TabIndex = 11
-        Me.maininc_chi_edu_high_school_label5.Text = "高校"
-        '
-        'maininc_chi_edu_mid_school_label5
-        '
-        Me.maininc_chi_edu_mid_school_label5.AutoSize = True
-        Me.maininc_chi_edu_mid_school_label5.Location = New System.Drawing.Point(290, 3)
-        Me.maininc_chi_edu_mid_school_label5.Name = "maininc_chi_edu_mid_school_label5"
-        Me.maininc_chi_edu_mid_school_label5.Size = New System.Drawing.Size(100, 12)
-        Me.maininc_chi_edu_mid_school_label5.TabIndex = 12
-        Me.maininc_chi_edu_mid_school_label5.Text = "中学校"
-        '
-        'maininc_chi_edu_ele_school_label5
-        '
-        Me.maininc_chi_edu_ele_school_label5.AutoSize = True
-        Me.maininc_chi_edu_ele_school_label5.Location = New System.Drawing.Point(180, 3)
-        Me.maininc_chi_edu_ele_school_label5.Name = "maininc_chi_edu_ele_school_label5"
-        Me.maininc_chi_edu_ele_school_label5.Size = New System.Drawing.Size(100, 12)
-        Me.maininc_chi_edu_ele_school_label5.TabIndex = 13
-        Me.maininc_chi_edu_ele_school_label5.Text = "小学校"
-        '
-        'maininc_chi_edu_kind_school_label5
-        '
-        Me.maininc_chi_edu_kind_school_label5.AutoSize = True
-        Me.maininc_chi_edu_kind_school_label5.Location = New System.Drawing.Point(70, 3)
-        Me.maininc_chi_edu_kind_school_label5.Name = "maininc_chi_edu_kind_school_label5"
-        Me.maininc_chi_edu_kind_school_label5.Size = New System.Drawing.Size(100, 12)
-        Me.maininc_chi_edu_kind_school_label5.TabIndex = 14
-        Me.maininc_chi_edu_kind_school_label5.Text = "幼稚園"
-        '
-        'maininc_chi_edu_all_val_panel5
-        '
-        Me.maininc_chi_edu_all_val_panel5.Controls.Add(Me.maininc_chi_edu_all_vals_label5)
-        Me.maininc_chi_edu_all_val_panel5.Controls.Add(Me.maininc_chi_edu_all_upval_label5)
-        Me.maininc_chi_edu_all_val_panel5.Location = New System.Drawing.Point(851, 74)
-        Me.maininc_chi_edu_all_val_panel5.Name = "maininc_chi_edu_all_val_panel5"
-        Me.maininc_chi_edu_all_val_panel5.Size = New System.Drawing.Size(91, 46)
-        Me.maininc_chi_edu_all_val_panel5.TabIndex = 11
-        '
-        'maininc_chi_edu_all_vals_label5
-        '
-        Me.maininc_chi_edu_all_vals_label5.AutoSize = True
-        Me.maininc_chi_edu_all_vals_label5.Location = New System.Drawing.Point(3, 3)
-        Me.maininc_chi_edu_all_vals_label5.Name = "maininc_chi_edu_all_vals_label5"
-        Me.maininc_chi_edu_all_vals_label5.Size = New System.Drawing.Size(60, 12)
-        Me.maininc_chi_edu_all_vals_label5.TabIndex = 0
-        Me.maininc_chi_edu_all_vals_label5.Text = "合計金額"
-        '
-        'maininc_chi_edu_all_upval_label5
-        '
-        Me.maininc_chi_edu_all_upval_label5.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_5BindingSource, "upall_val", True))
-        Me.maininc_chi_edu_all_upval_label5.Location = New System.Drawing.Point(3, 30)
-        Me.maininc_chi_edu_all_upval_label5.Name = "maininc_chi_edu_all_upval_label5"
-        Me.maininc_chi_edu_all_upval_label5.Size = New System.Drawing.Size(80, 12)
-        Me.maininc_chi_edu_all_upval_label5.TabIndex = 1
-        '
-        'maininc_chi_edu4
-        '
-        Me.maininc_chi_edu4.Controls.Add(Me.maininc_chi_edu_grade_label4)
-        Me.maininc_chi_edu4.Controls.Add(Me.maininc_chi_edu_year_label4)
-        Me.maininc_chi_edu4.Controls.Add(Me.maininc_chi_edu_year_text4)
-        Me.maininc_chi_edu4.Controls.Add(Me.maininc_chi_edu_status_label4)
-        Me.maininc_chi_edu4.Controls.Add(Me.maininc_chi_edu_status_combo4)
-        Me.maininc_chi_edu4.Controls.Add(Me.maininc_chi_edu_fs_age_label4)
-        Me.maininc_chi_edu4.Controls.Add(Me.maininc_chi_edu_age_label4)
-        Me.maininc_chi_edu4.Controls.Add(Me.maininc_chi_edu_fsno_label4)
-        Me.maininc_chi_edu4.Controls.Add(Me.maininc_chi_edu_fsno_text4)
-        Me.maininc_chi_edu4.Controls.Add(Me.maininc_chi_edu_school_val_panel4)
-        Me.maininc_chi_edu4.Controls.Add(Me.maininc_chi_edu_school_type_panel4)
-        Me.maininc_chi_edu4.Controls.Add(Me.maininc_chi_edu_all_val_panel4)
-        Me.maininc_chi_edu4.Location = New System.Drawing.Point(6, 550)
-        Me.maininc_chi_edu4.Name = "maininc_chi_edu4"
-        Me.maininc_chi_edu4.Size = New System.Drawing.Size(951, 124)
-        Me.maininc_chi_edu4.TabIndex = 6
-        '
-        'maininc_chi_edu_grade_label4
-        '
-        Me.maininc_chi_edu_grade_label4.AutoSize = True
-        Me.maininc_chi_edu_grade_label4.Location = New System.Drawing.Point(413, 8)
-        Me.maininc_chi_edu_grade_label4.Name = "maininc_chi_edu_grade_label4"
-        Me.maininc_chi_edu_grade_label4.Size = New System.Drawing.Size(30, 12)
-        Me.maininc_chi_edu_grade_label4.TabIndex = 0
-        Me.maininc_chi_edu_grade_label4.Text = "年生"
-        '
-        'maininc_chi_edu_year_label4
-        '
-        Me.maininc_chi_edu_year_label4.AutoSize = True
-        Me.maininc_chi_edu_year_label4.Location = New System.Drawing.Point(351, 8)
-        Me.maininc_chi_edu_year_label4.Name = "maininc_chi_edu_year_label4"
-        Me.maininc_chi_edu_year_label4.Size = New System.Drawing.Size(30, 12)
-        Me.maininc_chi_edu_year_label4.TabIndex = 1
-        Me.maininc_chi_edu_year_label4.Text = "学年"
-        '
-        'maininc_chi_edu_year_text4
-        '
-        Me.maininc_chi_edu_year_text4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_4BindingSource, "sch_status_grade", True))
-        Me.maininc_chi_edu_year_text4.Location = New System.Drawing.Point(387, 8)
-        Me.maininc_chi_edu_year_text4.Name = "maininc_chi_edu_year_text4"
-        Me.maininc_chi_edu_year_text4.Size = New System.Drawing.Size(20, 12)
-        Me.maininc_chi_edu_year_text4.TabIndex = 2
-        '
-        'maininc_chi_edu_status_label4
-        '
-        Me.maininc_chi_edu_status_label4.AutoSize = True
-        Me.maininc_chi_edu_status_label4.Location = New System.Drawing.Point(229, 8)
-        Me.maininc_chi_edu_status_label4.Name = "maininc_chi_edu_status_label4"
-        Me.maininc_chi_edu_status_label4.Size = New System.Drawing.Size(50, 12)
-        Me.maininc_chi_edu_status_label4.TabIndex = 3
-        Me.maininc_chi_edu_status_label4.Text = "就学状況"
-        '
-        'maininc_chi_edu_status_combo4
-        '
-        Me.maininc_chi_edu_status_combo4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_4BindingSource, "sch_status_mno", True))
-        Me.maininc_chi_edu_status_combo4.Location = New System.Drawing.Point(285, 8)
-        Me.maininc_chi_edu_status_combo4.Name = "maininc_chi_edu_status_combo4"
-        Me.maininc_chi_edu_status_combo4.Size = New System.Drawing.Size(60, 12)
-        Me.maininc_chi_edu_status_combo4.TabIndex = 4
-        '
-        'maininc_chi_edu_fs_age_label4
-        '
-        Me.maininc_chi_edu_fs_age_label4.AutoSize = True
-        Me.maininc_chi_edu_fs_age_label4.Location = New System.Drawing.Point(183, 8)
-        Me.maininc_chi_edu_fs_age_label4.Name = "maininc_chi_edu_fs_age_label4"
-        Me.maininc_chi_edu_fs_age_label4.Size = New System.Drawing.Size(40, 12)
-        Me.maininc_chi_edu_fs_age_label4.TabIndex = 5
-        '
-        'maininc_chi_edu_age_label4
-        '
-        Me.maininc_chi_edu_age_label4.AutoSize = True
-        Me.maininc_chi_edu_age_label4.Location = New System.Drawing.Point(147, 8)
-        Me.maininc_chi_edu_age_label4.Name = "maininc_chi_edu_age_label4"
-        Me.maininc_chi_edu_age_label4.Size = New System.Drawing.Size(30, 12)
-        Me.maininc_chi_edu_age_label4.TabIndex = 6
-        Me.maininc_chi_edu_age_label4.Text = "年齢"
-        '
-        'maininc_chi_edu_fsno_label4
-        '
-        Me.maininc_chi_edu_fsno_label4.AutoSize = True
-        Me.maininc_chi_edu_fsno_label4.Location = New System.Drawing.Point(5, 8)
-        Me.maininc_chi_edu_fsno_label4.Name = "maininc_chi_edu_fsno_label4"
-        Me.maininc_chi_edu_fsno_label4.Size = New System.Drawing.Size(40, 12)
-        Me.maininc_chi_edu_fsno_label4.TabIndex = 7
-        Me.maininc_chi_edu_fsno_label4.Text = "お子様"
-        '
-        'maininc_chi_edu_fsno_text4
-        '
-        Me.maininc_chi_edu_fsno_text4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_4BindingSource, "child_edu_fs_no", True))
-        Me.maininc_chi_edu_fsno_text4.Location = New System.Drawing.Point(51, 8)
-        Me.maininc_chi_edu_fsno_text4.Name = "maininc_chi_edu_fsno_text4"
-        Me.maininc_chi_edu_fsno_text4.Size = New System.Drawing.Size(90, 12)
-        Me.maininc_chi_edu_fsno_text4.TabIndex = 8
-        '
-        'maininc_chi_edu_school_val_panel4
-        '
-        Me.maininc_chi_edu_school_val_panel4.Controls.Add(Me.maininc_chi_edu_kind_school_val4)
-        Me.maininc_chi_edu_school_val_panel4.Controls.Add(Me.maininc_chi_edu_colleges_val_label4)
-        Me.maininc_chi_edu_school_val_panel4.Controls.Add(Me.maininc_chi_edu_college_val_det_btn4)
-        Me.maininc_chi_edu_school_val_panel4.Controls.Add(Me.maininc_chi_edu_college_val_label4)
-        Me.maininc_chi_edu_school_val_panel4.Controls.Add(Me.maininc_chi_edu_high_val_det_btn4)
-        Me.maininc_chi_edu_school_val_panel4.Controls.Add(Me.maininc_chi_edu_high_val_label4)
-        Me.maininc_chi_edu_school_val_panel4.Controls.Add(Me.maininc_chi_edu_mid_val_det_btn4)
-        Me.maininc_chi_edu_school_val_panel4.Controls.Add(Me.maininc_chi_edu_mid_val_label4)
-        Me.maininc_chi_edu_school_val_panel4.Controls.Add(Me.maininc_chi_edu_ele_val_det_btn4)
-        Me.maininc_chi_edu_school_val_panel4.Controls.Add(Me.maininc_chi_edu_ele_val_label4)
-        Me.maininc_chi_edu_school_val_panel4.Controls.Add(Me.maininc_chi_edu_kind_val_det_btn4)
-        Me.maininc_chi_edu_school_val_panel4.Controls.Add(Me.maininc_chi_edu_kind_val_label4)
-        Me.maininc_chi_edu_school_val_panel4.Controls.Add(Me.maininc_chi_edu_school_val_label4)
-        Me.maininc_chi_edu_school_val_panel4.Controls.Add(Me.maininc_chi_edu_all_val_label4)
-        Me.maininc_chi_edu_school_val_panel4.Controls.Add(Me.maininc_chi_edu_ele_school_val4)
-        Me.maininc_chi_edu_school_val_panel4.Controls.Add(Me.maininc_chi_edu_mid_school_val4)
-        Me.maininc_chi_edu_school_val_panel4.Controls.Add(Me.maininc_chi_edu_high_school_val4)
-        Me.maininc_chi_edu_school_val_panel4.Controls.Add(Me.maininc_chi_edu_college_school_val4)
-        Me.maininc_chi_edu_school_val_panel4.Controls.Add(Me.maininc_chi_edu_school_test_val_btn4)
-        Me.maininc_chi_edu_school_val_panel4.Location = New System.Drawing.Point(3, 74)
-        Me.maininc_chi_edu_school_val_panel4.Name = "maininc_chi_edu_school_val_panel4"
-        Me.maininc_chi_edu_school_val_panel4.Size = New System.Drawing.Size(845, 46)
-        Me.maininc_chi_edu_school_val_panel4.TabIndex = 9
-        '
-        'maininc_chi_edu_kind_school_val4
-        '
-        Me.maininc_chi_edu_kind_school_val4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_4BindingSource, "kind_school_val", True))
-        Me.maininc_chi_edu_kind_school_val4.Location = New System.Drawing.Point(70, 19)
-        Me.maininc_chi_edu_kind_school_val4.Name = "maininc_chi_edu_kind_school_val4"
-        Me.maininc_chi_edu_kind_school_val4.Size = New System.Drawing.Size(58, 19)
-        Me.maininc_chi_edu_kind_school_val4.TabIndex = 0
-        '
-        'maininc_chi_edu_colleges_val_label4
-        '
-        Me.maininc_chi_edu_colleges_val_label4.AutoSize = True
-        Me.maininc_chi_edu_colleges_val_label4.Location = New System.Drawing.Point(620, 3)
-        Me.maininc_chi_edu_colleges_val_label4.Name = "maininc_chi_edu_colleges_val_label4"
-        Me.maininc_chi_edu_colleges_val_label4.Size = New System.Drawing.Size(100, 12)
-        Me.maininc_chi_edu_colleges_val_label4.TabIndex = 1
-        Me.maininc_chi_edu_colleges_val_label4.Text = "大学等"
-        '
-        'maininc_chi_edu_college_val_det_btn4
-        '
-        Me.maininc_chi_edu_college_val_det_btn4.Location = New System.Drawing.Point(570, 18)
-        Me.maininc_chi_edu_college_val_det_btn4.Name = "maininc_chi_edu_college_val_det_btn4"
-        Me.maininc_chi_edu_college_val_det_btn4.Size = New System.Drawing.Size(40, 21)
-        Me.maininc_chi_edu_college_val_det_btn4.TabIndex = 2
-        Me.maininc_chi_edu_college_val_det_btn4.Text = "詳細"
-        Me.maininc_chi_edu_college_val_det_btn4.UseVisualStyleBackColor = True
-        '
-        'maininc_chi_edu_college_val_label4
-        '
-        Me.maininc_chi_edu_college_val_label4.AutoSize = True
-        Me.maininc_chi_edu_college_val_label4.Location = New System.Drawing.Point(510, 3)
-        Me.maininc_chi_edu_college_val_label4.Name = "maininc_chi_edu_college_val_label4"
-        Me.maininc_chi_edu_college_val_label4.Size = New System.Drawing.Size(100, 12)
-        Me.maininc_chi_edu_college_val_label4.TabIndex = 3
-        Me.maininc_chi_edu_college_val_label4.Text = "大学"
-        '
-        'maininc_chi_edu_high_val_det_btn4
-        '
-        Me.maininc_chi_edu_high_val_det_btn4.Location = New System.Drawing.Point(460, 18)
-        Me.maininc_chi_edu_high_val_det_btn4.Name = "maininc_chi_edu_high_val_det_btn4"
-        Me.maininc_chi_edu_high_val_det_btn4.Size = New System.Drawing.Size(40, 21)
-        Me.maininc_chi_edu_high_val_det_btn4.TabIndex = 4
-        Me.maininc_chi_edu_high_val_det_btn4.Text = "詳細"
-        Me.maininc_chi_edu_high_val_det_btn4.UseVisualStyleBackColor = True
-        '
-        'maininc_chi_edu_high_val_label4
-        '
-        Me.maininc_chi_edu_high_val_label4.AutoSize = True
-        Me.maininc_chi_edu_high_val_label4.Location = New System.Drawing.Point(400, 3)
-        Me.maininc_chi_edu_high_val_label4.Name = "maininc_chi_edu_high_val_label4"
-        Me.maininc_chi_edu_high_val_label4.Size = New System.Drawing.Size(100, 12)
-        Me.maininc_chi_edu_high_val_label4.TabIndex = 5
-        Me.maininc_chi_edu_high_val_label4.Text = "高校"
-        '
-        'maininc_chi_edu_mid_val_det_btn4
-        '
-        Me.maininc_chi_edu_mid_val_det_btn4.Location = New System.Drawing.Point(350, 18)
-        Me.maininc_chi_edu_mid_val_det_btn4.Name = "maininc_chi_edu_mid_val_det_btn4"
-        Me.maininc_chi_edu_mid_val_det_btn4.Size = New System.Drawing.Size(40, 21)
-        Me.maininc_chi_edu_mid_val_det_btn4.TabIndex = 6
-        Me.maininc_chi_edu_mid_val_det_btn4.Text = "詳細"
-        Me.maininc_chi_edu_mid_val_det_btn4.UseVisualStyleBackColor = True
-        '
-        'maininc_chi_edu_mid_val_label4
-        '
-        Me.maininc_chi_edu_mid_val_label4.AutoSize = True
-        Me.maininc_chi_edu_mid_val_label4.Location = New System.Drawing.Point(290, 3)
-        Me.maininc_chi_edu_mid_val_label4.Name = "maininc_chi_edu_mid_val_label4"
-        Me.maininc_chi_edu_mid_val_label4.Size = New System.Drawing.Size(100, 12)
-        Me.maininc_chi_edu_mid_val_label4.TabIndex = 7
-        Me.maininc_chi_edu_mid_val_label4.Text = "中学校"
-        '
-        'maininc_chi_edu_ele_val_det_btn4
-        '
-        Me.maininc_chi_edu_ele_val_det_btn4.Location = New System.Drawing.Point(240, 18)
-        Me.maininc_chi_edu_ele_val_det_btn4.Name = "maininc_chi_edu_ele_val_det_btn4"
-        Me.maininc_chi_edu_ele_val_det_btn4.Size = New System.Drawing.Size(40, 21)
-        Me.maininc_chi_edu_ele_val_det_btn4.TabIndex = 8
-        Me.maininc_chi_edu_ele_val_det_btn4.Text = "詳細"
-        Me.maininc_chi_edu_ele_val_det_btn4.UseVisualStyleBackColor = True
-        '
-        'maininc_chi_edu_ele_val_label4
-        '
-        Me.maininc_chi_edu_ele_val_label4.AutoSize = True
-        Me.maininc_chi_edu_ele_val_label4.Location = New System.Drawing.Point(180, 3)
-        Me.maininc_chi_edu_ele_val_label4.Name = "maininc_chi_edu_ele_val_label4"
-        Me.maininc_chi_edu_ele_val_label4.Size = New System.Drawing.Size(100, 12)
-        Me.maininc_chi_edu_ele_val_label4.TabIndex = 9
-        Me.maininc_chi_edu_ele_val_label4.Text = "小学校"
-        '
-        'maininc_chi_edu_kind_val_det_btn4
-        '
-        Me.maininc_chi_edu_kind_val_det_btn4.Location = New System.Drawing.Point(130, 18)
-        Me.maininc_chi_edu_kind_val_det_btn4.Name = "maininc_chi_edu_kind_val_det_btn4"
-        Me.maininc_chi_edu_kind_val_det_btn4.Size = New System.Drawing.Size(40, 21)
-        Me.maininc_chi_edu_kind_val_det_btn4.TabIndex = 10
-        Me.maininc_chi_edu_kind_val_det_btn4.Text = "詳細"
-        Me.maininc_chi_edu_kind_val_det_btn4.UseVisualStyleBackColor = True
-        '
-        'maininc_chi_edu_kind_val_label4
-        '
-        Me.maininc_chi_edu_kind_val_label4.AutoSize = True
-        Me.maininc_chi_edu_kind_val_label4.Location = New System.Drawing.Point(70, 3)
-        Me.maininc_chi_edu_kind_val_label4.Name = "maininc_chi_edu_kind_val_label4"
-        Me.maininc_chi_edu_kind_val_label4.Size = New System.Drawing.Size(100, 12)
-        Me.maininc_chi_edu_kind_val_label4.TabIndex = 11
-        Me.maininc_chi_edu_kind_val_label4.Text = "幼稚園"
-        '
-        'maininc_chi_edu_school_val_label4
-        '
-        Me.maininc_chi_edu_school_val_label4.AutoSize = True
-        Me.maininc_chi_edu_school_val_label4.Location = New System.Drawing.Point(5, 24)
-        Me.maininc_chi_edu_school_val_label4.Name = "maininc_chi_edu_school_val_label4"
-        Me.maininc_chi_edu_school_val_label4.Size = New System.Drawing.Size(60, 12)
-        Me.maininc_chi_edu_school_val_label4.TabIndex = 12
-        Me.maininc_chi_edu_school_val_label4.Text = "教育費"
-        '
-        'maininc_chi_edu_all_val_label4
-        '
-        Me.maininc_chi_edu_all_val_label4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_4BindingSource, "all_val", True))
-        Me.maininc_chi_edu_all_val_label4.Location = New System.Drawing.Point(3, 17)
-        Me.maininc_chi_edu_all_val_label4.Name = "maininc_chi_edu_all_val_label4"
-        Me.maininc_chi_edu_all_val_label4.Size = New System.Drawing.Size(80, 12)
-        Me.maininc_chi_edu_all_val_label4.TabIndex = 13
-        '
-        'maininc_chi_edu_ele_school_val4
-        '
-        Me.maininc_chi_edu_ele_school_val4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_4BindingSource, "ele_school_val", True))
-        Me.maininc_chi_edu_ele_school_val4.Location = New System.Drawing.Point(180, 19)
-        Me.maininc_chi_edu_ele_school_val4.Name = "maininc_chi_edu_ele_school_val4"
-        Me.maininc_chi_edu_ele_school_val4.Size = New System.Drawing.Size(58, 19)
-        Me.maininc_chi_edu_ele_school_val4.TabIndex = 14
-        '
-        'maininc_chi_edu_mid_school_val4
-        '
-        Me.maininc_chi_edu_mid_school_val4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_4BindingSource, "mid_school_val", True))
-        Me.maininc_chi_edu_mid_school_val4.Location = New System.Drawing.Point(290, 19)
-        Me.maininc_chi_edu_mid_school_val4.Name = "maininc_chi_edu_mid_school_val4"
-        Me.maininc_chi_edu_mid_school_val4.Size = New System.Drawing.Size(58, 19)
-        Me.maininc_chi_edu_mid_school_val4.TabIndex = 15
-        '
-        'maininc_chi_edu_high_school_val4
-        '
-        Me.maininc_chi_edu_high_school_val4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_4BindingSource, "high_school_val", True))
-        Me.maininc_chi_edu_high_school_val4.Location = New System.Drawing.Point(400, 19)
-        Me.maininc_chi_edu_high_school_val4.Name = "maininc_chi_edu_high_school_val4"
-        Me.maininc_chi_edu_high_school_val4.Size = New System.Drawing.Size(58, 19)
-        Me.maininc_chi_edu_high_school_val4.TabIndex = 16
-        '
-        'maininc_chi_edu_college_school_val4
-        '
-        Me.maininc_chi_edu_college_school_val4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_4BindingSource, "univ_school_val", True))
-        Me.maininc_chi_edu_college_school_val4.Location = New System.Drawing.Point(510, 19)
-        Me.maininc_chi_edu_college_school_val4.Name = "maininc_chi_edu_college_school_val4"
-        Me.maininc_chi_edu_college_school_val4.Size = New System.Drawing.Size(58, 19)
-        Me.maininc_chi_edu_college_school_val4.TabIndex = 17
-        '
-        'maininc_chi_edu_school_test_val_btn4
-        '
-        Me.maininc_chi_edu_school_test_val_btn4.Location = New System.Drawing.Point(620, 17)
-        Me.maininc_chi_edu_school_test_val_btn4.Name = "maininc_chi_edu_school_test_val_btn4"
-        Me.maininc_chi_edu_school_test_val_btn4.Size = New System.Drawing.Size(100, 23)
-        Me.maininc_chi_edu_school_test_val_btn4.TabIndex = 18
-        Me.maininc_chi_edu_school_test_val_btn4.Text = "教育費参考資料"
-        Me.maininc_chi_edu_school_test_val_btn4.UseVisualStyleBackColor = True
-        '
-        'maininc_chi_edu_school_type_panel4
-        '
-        Me.maininc_chi_edu_school_type_panel4.Controls.Add(Me.maininc_chi_edu_area_mno4)
-        Me.maininc_chi_edu_school_type_panel4.Controls.Add(Me.maininc_chi_edu_area_label4)
-        Me.maininc_chi_edu_school_type_panel4.Controls.Add(Me.maininc_chi_edu_study_mno4)
-        Me.maininc_chi_edu_school_type_panel4.Controls.Add(Me.maininc_chi_edu_colleges_label4)
-        Me.maininc_chi_edu_school_type_panel4.Controls.Add(Me.maininc_chi_edu_college_mno4)
-        Me.maininc_chi_edu_school_type_panel4.Controls.Add(Me.maininc_chi_edu_high_school_mno4)
-        Me.maininc_chi_edu_school_type_panel4.Controls.Add(Me.maininc_chi_edu_mid_school_mno4)
-        Me.maininc_chi_edu_school_type_panel4.Controls.Add(Me.maininc_chi_edu_ele_school_mno4)
-        Me.maininc_chi_edu_school_type_panel4.Controls.Add(Me.maininc_chi_edu_kind_school_mno4)
-        Me.maininc_chi_edu_school_type_panel4.Controls.Add(Me.maininc_chi_edu_school_type_label4)
-        Me.maininc_chi_edu_school_type_panel4.Controls.Add(Me.maininc_chi_edu_college_label4)
-        Me.maininc_chi_edu_school_type_panel4.Controls.Add(Me.maininc_chi_edu_high_school_label4)
-        Me.maininc_chi_edu_school_type_panel4.Controls.Add(Me.maininc_chi_edu_mid_school_label4)
-        Me.maininc_chi_edu_school_type_panel4.Controls.Add(Me.maininc_chi_edu_ele_school_label4)
-        Me.maininc_chi_edu_school_type_panel4.Controls.Add(Me.maininc_chi_edu_kind_school_label4)
-        Me.maininc_chi_edu_school_type_panel4.Location = New System.Drawing.Point(3, 26)
-        Me.maininc_chi_edu_school_type_panel4.Name = "maininc_chi_edu_school_type_panel4"
-        Me.maininc_chi_edu_school_type_panel4.Size = New System.Drawing.Size(941, 46)
-        Me.maininc_chi_edu_school_type_panel4.TabIndex = 10
-        '
-        'maininc_chi_edu_area_mno4
-        '
-        Me.maininc_chi_edu_area_mno4.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_4BindingSource, "area_mno", True))
-        Me.maininc_chi_edu_area_mno4.DataSource = Me.Areamst33BindingSource
-        Me.maininc_chi_edu_area_mno4.DisplayMember = "area_name"
-        Me.maininc_chi_edu_area_mno4.FormattingEnabled = True
-        Me.maininc_chi_edu_area_mno4.Location = New System.Drawing.Point(730, 19)
-        Me.maininc_chi_edu_area_mno4.Name = "maininc_chi_edu_area_mno4"
-        Me.maininc_chi_edu_area_mno4.Size = New System.Drawing.Size(100, 20)
-        Me.maininc_chi_edu_area_mno4.TabIndex = 0
-        Me.maininc_chi_edu_area_mno4.ValueMember = "area_name"
-        '
-        'maininc_chi_edu_area_label4
-        '
-        Me.maininc_chi_edu_area_label4.AutoSize = True
-        Me.maininc_chi_edu_area_label4.Location = New System.Drawing.Point(730, 3)
-        Me.maininc_chi_edu_area_label4.Name = "maininc_chi_edu_area_label4"
-        Me.maininc_chi_edu_area_label4.Size = New System.Drawing.Size(100, 12)
-        Me.maininc_chi_edu_area_label4.TabIndex = 1
-        Me.maininc_chi_edu_area_label4.Text = "住まい"
-        '
-        'maininc_chi_edu_study_mno4
-        '
-        Me.maininc_chi_edu_study_mno4.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_4BindingSource, "study_mno", True))
-        Me.maininc_chi_edu_study_mno4.DataSource = Me.Studymst33BindingSource
-        Me.maininc_chi_edu_study_mno4.DisplayMember = "study_name"
-        Me.maininc_chi_edu_study_mno4.FormattingEnabled = True
-        Me.maininc_chi_edu_study_mno4.Location = New System.Drawing.Point(620, 19)
-        Me.maininc_chi_edu_study_mno4.Name = "maininc_chi_edu_study_mno4"
-        Me.maininc_chi_edu_study_mno4.Size = New System.Drawing.Size(100, 20)
-        Me.maininc_chi_edu_study_mno4.TabIndex = 2
-        Me.maininc_chi_edu_study_mno4.ValueMember = "study_name"
-        '
-        'maininc_chi_edu_colleges_label4
-        '
-        Me.maininc_chi_edu_colleges_label4.AutoSize = True
-        Me.maininc_chi_edu_colleges_label4.Location = New System.Drawing.Point(620, 3)
-        Me.maininc_chi_edu_colleges_label4.Name = "maininc_chi_edu_colleges_label4"
-        Me.maininc_chi_edu_colleges_label4.Size = New System.Drawing.Size(100, 12)
-        Me.maininc_chi_edu_colleges_label4.TabIndex = 3
-        Me.maininc_chi_edu_colleges_label4.Text = "学部"
-        '
-        'maininc_chi_edu_college_mno4
-        '
-        Me.maininc_chi_edu_college_mno4.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_4BindingSource, "collenge_mno", True))
-        Me.maininc_chi_edu_college_mno4.DataSource = Me.Collengemst33BindingSource
-        Me.maininc_chi_edu_college_mno4.DisplayMember = "collenge_name"
-        Me.maininc_chi_edu_college_mno4.FormattingEnabled = True
-        Me.maininc_chi_edu_college_mno4.Location = New System.Drawing.Point(510, 19)
-        Me.maininc_chi_edu_college_mno4.Name = "maininc_chi_edu_college_mno4"
-        Me.maininc_chi_edu_college_mno4.Size = New System.Drawing.Size(100, 20)
-        Me.maininc_chi_edu_college_mno4.TabIndex = 4
-        Me.maininc_chi_edu_college_mno4.ValueMember = "collenge_name"
-        '
-        'maininc_chi_edu_high_school_mno4
-        '
-        Me.maininc_chi_edu_high_school_mno4.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_4BindingSource, "high_school_mno", True))
-        Me.maininc_chi_edu_high_school_mno4.DataSource = Me.Schoolmstmi3BindingSource
-        Me.maininc_chi_edu_high_school_mno4.DisplayMember = "school_name"
-        Me.maininc_chi_edu_high_school_mno4.FormattingEnabled = True
-        Me.maininc_chi_edu_high_school_mno4.Location = New System.Drawing.Point(400, 19)
-        Me.maininc_chi_edu_high_school_mno4.Name = "maininc_chi_edu_high_school_mno4"
-        Me.maininc_chi_edu_high_school_mno4.Size = New System.Drawing.Size(100, 20)
-        Me.maininc_chi_edu_high_school_mno4.TabIndex = 5
-        Me.maininc_chi_edu_high_school_mno4.ValueMember = "school_name"
-        '
-        'maininc_chi_edu_mid_school_mno4
-        '
-        Me.maininc_chi_edu_mid_school_mno4.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_4BindingSource, "mid_school_mno", True))
-        Me.maininc_chi_edu_mid_school_mno4.DataSource = Me.Schoolmstmi31BindingSource
-        Me.maininc_chi_edu_mid_school_mno4.DisplayMember = "school_name"
-        Me.maininc_chi_edu_mid_school_mno4.FormattingEnabled = True
-        Me.maininc_chi_edu_mid_school_mno4.Location = New System.Drawing.Point(290, 19)
-        Me.maininc_chi_edu_mid_school_mno4.Name = "maininc_chi_edu_mid_school_mno4"
-        Me.maininc_chi_edu_mid_school_mno4.Size = New System.Drawing.Size(100, 20)
-        Me.maininc_chi_edu_mid_school_mno4.TabIndex = 6
-        Me.maininc_chi_edu_mid_school_mno4.ValueMember = "school_name"
-        '
-        'maininc_chi_edu_ele_school_mno4
-        '
-        Me.maininc_chi_edu_ele_school_mno4.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_4BindingSource, "ele_school_mno", True))
-        Me.maininc_chi_edu_ele_school_mno4.DataSource = Me.Schoolmstmi32BindingSource
-        Me.maininc_chi_edu_ele_school_mno4.DisplayMember = "school_name"
-        Me.maininc_chi_edu_ele_school_mno4.FormattingEnabled = True
-        Me.maininc_chi_edu_ele_school_mno4.Location = New System.Drawing.Point(180, 19)
-        Me.maininc_chi_edu_ele_school_mno4.Name = "maininc_chi_edu_ele_school_mno4"
-        Me.maininc_chi_edu_ele_school_mno4.Size = New System.Drawing.Size(100, 20)
-        Me.maininc_chi_edu_ele_school_mno4.TabIndex = 7
-        Me.maininc_chi_edu_ele_school_mno4.ValueMember = "school_name"
-        '
-        'maininc_chi_edu_kind_school_mno4
-        '
-        Me.maininc_chi_edu_kind_school_mno4.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_4BindingSource, "kind_school_mno", True))
-        Me.maininc_chi_edu_kind_school_mno4.DataSource = Me.Schoolmstmi33BindingSource
-        Me.maininc_chi_edu_kind_school_mno4.DisplayMember = "school_name"
-        Me.maininc_chi_edu_kind_school_mno4.FormattingEnabled = True
-        Me.maininc_chi_edu_kind_school_mno4.Location = New System.Drawing.Point(70, 19)
-        Me.maininc_chi_edu_kind_school_mno4.Name = "maininc_chi_edu_kind_school_mno4"
-        Me.maininc_chi_edu_kind_school_mno4.Size = New System.Drawing.Size(100, 20)
-        Me.maininc_chi_edu_kind_school_mno4.TabIndex = 8
-        Me.maininc_chi_edu_kind_school_mno4.ValueMember = "school_name"
-        '
-        'maininc_chi_edu_school_type_label4
-        '
-        Me.maininc_chi_edu_school_type_label4.AutoSize = True
-        Me.maininc_chi_edu_school_type_label4.Location = New System.Drawing.Point(5, 24)
-        Me.maininc_chi_edu_school_type_label4.Name = "maininc_chi_edu_school_type_label4"
-        Me.maininc_chi_edu_school_type_label4.Size = New System.Drawing.Size(60, 12)
-        Me.maininc_chi_edu_school_type_label4.TabIndex = 9
-        Me.maininc_chi_edu_school_type_label4.Text = "学校種別"
-        '
-        'maininc_chi_edu_college_label4
-        '
-        Me.maininc_chi_edu_college_label4.AutoSize = True
-        Me.maininc_chi_edu_college_label4.Location = New System.Drawing.Point(510, 3)
-        Me.maininc_chi_edu_college_label4.Name = "maininc_chi_edu_college_label4"
-        Me.maininc_chi_edu_college_label4.Size = New System.Drawing.Size(100, 12)
-        Me.maininc_chi_edu_college_label4.TabIndex = 10
-        Me.maininc_chi_edu_college_label4.Text = "大学"
-        '
-        'maininc_chi_edu_high_school_label4
-        '
-        Me.maininc_chi_edu_high_school_label4.AutoSize = True
-        Me.maininc_chi_edu_high_school_label4.Location = New System.Drawing.Point(400, 3)
-        Me.maininc_chi_edu_high_school_label4.Name = "maininc_chi_edu_high_school_label4"
-        Me.maininc_chi_edu_high_school_label4.Size = New System.Drawing.Size(100, 12)
-        Me.maininc_chi_edu_high_school_label4.TabIndex = 11
-        Me.maininc_chi_edu_high_school_label4.Text = "高校"
-        '
-        'maininc_chi_edu_mid_school_label4
-        '
-        Me.maininc_chi_edu_mid_school_label4.AutoSize = True
-        Me.maininc_chi_edu_mid_school_label4.Location = New System.Drawing.Point(290, 3)
-        Me.maininc_chi_edu_mid_school_label4.Name = "maininc_chi_edu_mid_school_label4"
-        Me.maininc_chi_edu_mid_school_label4.Size = New System.Drawing.Size(100, 12)
-        Me.maininc_chi_edu_mid_school_label4.TabIndex = 12
-        Me.maininc_chi_edu_mid_school_label4.Text = "中学校"
-        '
-        'maininc_chi_edu_ele_school_label4
-        '
-        Me.maininc_chi_edu_ele_school_label4.AutoSize = True
-        Me.maininc_chi_edu_ele_school_label4.Location = New System.Drawing.Point(180, 3)
-        Me.maininc_chi_edu_ele_school_label4.Name = "maininc_chi_edu_ele_school_label4"
-        Me.maininc_chi_edu_ele_school_label4.Size = New System.Drawing.Size(100, 12)
-        Me.maininc_chi_edu_ele_school_label4.TabIndex = 13
-        Me.maininc_chi_edu_ele_school_label4.Text = "小学校"
-        '
-        'maininc_chi_edu_kind_school_label4
-        '
-        Me.maininc_chi_edu_kind_school_label4.AutoSize = True
-        Me.maininc_chi_edu_kind_school_label4.Location = New System.Drawing.Point(70, 3)
-        Me.maininc_chi_edu_kind_school_label4.Name = "maininc_chi_edu_kind_school_label4"
-        Me.maininc_chi_edu_kind_school_label4.Size = New System.Drawing.Size(100, 12)
-        Me.maininc_chi_edu_kind_school_label4.TabIndex = 14
-        Me.maininc_chi_edu_kind_school_label4.Text = "幼稚園"
-        '
-        'maininc_chi_edu_all_val_panel4
-        '
-        Me.maininc_chi_edu_all_val_panel4.Controls.Add(Me.maininc_chi_edu_all_vals_label4)
-        Me.maininc_chi_edu_all_val_panel4.Controls.Add(Me.maininc_chi_edu_all_upval_label4)
-        Me.maininc_chi_edu_all_val_panel4.Location = New System.Drawing.Point(851, 74)
-        Me.maininc_chi_edu_all_val_panel4.Name = "maininc_chi_edu_all_val_panel4"
-        Me.maininc_chi_edu_all_val_panel4.Size = New System.Drawing.Size(91, 46)
-        Me.maininc_chi_edu_all_val_panel4.TabIndex = 11
-        '
-        'maininc_chi_edu_all_vals_label4
-        '
-        Me.maininc_chi_edu_all_vals_label4.AutoSize = True
-        Me.maininc_chi_edu_all_vals_label4.Location = New System.Drawing.Point(3, 3)
-        Me.maininc_chi_edu_all_vals_label4.Name = "maininc_chi_edu_all_vals_label4"
-        Me.maininc_chi_edu_all_vals_label4.Size = New System.Drawing.Size(60, 12)
-        Me.maininc_chi_edu_all_vals_label4.TabIndex = 0
-        Me.maininc_chi_edu_all_vals_label4.Text = "合計金額"
-        '
-        'maininc_chi_edu_all_upval_label4
-        '
-        Me.maininc_chi_edu_all_upval_label4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_4BindingSource, "upall_val", True))
-        Me.maininc_chi_edu_all_upval_label4.Location = New System.Drawing.Point(3, 30)
-        Me.maininc_chi_edu_all_upval_label4.Name = "maininc_chi_edu_all_upval_label4"
-        Me.maininc_chi_edu_all_upval_label4.Size = New System.Drawing.Size(80, 12)
-        Me.maininc_chi_edu_all_upval_label4.TabIndex = 1
-        '
-        'maininc_chi_edu3
-        '
-        Me.maininc_chi_edu3.Controls.Add(Me.maininc_chi_edu_grade_label3)
-        Me.maininc_chi_edu3.Controls.Add(Me.maininc_chi_edu_year_label3)
-        Me.maininc_chi_edu3.Controls.Add(Me.maininc_chi_edu_year_text3)
-        Me.maininc_chi_edu3.Controls.Add(Me.maininc_chi_edu_status_label3)
-        Me.maininc_chi_edu3.Controls.Add(Me.maininc_chi_edu_status_combo3)
-        Me.maininc_chi_edu3.Controls.Add(Me.maininc_chi_edu_fs_age_label3)
-        Me.maininc_chi_edu3.Controls.Add(Me.maininc_chi_edu_age_label3)
-        Me.maininc_chi_edu3.Controls.Add(Me.maininc_chi_edu_fsno_label3)
-        Me.maininc_chi_edu3.Controls.Add(Me.maininc_chi_edu_fsno_text3)
-        Me.maininc_chi_edu3.Controls.Add(Me.maininc_chi_edu_school_val_panel3)
-        Me.maininc_chi_edu3.Controls.Add(Me.maininc_chi_edu_school_type_panel3)
-        Me.maininc_chi_edu3.Controls.Add(Me.maininc_chi_edu_all_val_panel3)
-        Me.maininc_chi_edu3.Location = New System.Drawing.Point(6, 678)
-        Me.maininc_chi_edu3.Name = "maininc_chi_edu3"
-        Me.maininc_chi_edu3.Size = New System.Drawing.Size(951, 124)
-        Me.maininc_chi_edu3.TabIndex = 7
-        '
-        'maininc_chi_edu_grade_label3
-        '
-        Me.maininc_chi_edu_grade_label3.AutoSize = True
-        Me.maininc_chi_edu_grade_label3.Location = New System.Drawing.Point(413, 8)
-        Me.maininc_chi_edu_grade_label3.Name = "maininc_chi_edu_grade_label3"
-        Me.maininc_chi_edu_grade_label3.Size = New System.Drawing.Size(30, 12)
-        Me.maininc_chi_edu_grade_label3.TabIndex = 0
-        Me.maininc_chi_edu_grade_label3.Text = "年生"
-        '
-        'maininc_chi_edu_year_label3
-        '
-        Me.maininc_chi_edu_year_label3.AutoSize = True
-        Me.maininc_chi_edu_year_label3.Location = New System.Drawing.Point(351, 8)
-        Me.maininc_chi_edu_year_label3.Name = "maininc_chi_edu_year_label3"
-        Me.maininc_chi_edu_year_label3.Size = New System.Drawing.Size(30, 12)
-        Me.maininc_chi_edu_year_label3.TabIndex = 1
-        Me.maininc_chi_edu_year_label3.Text = "学年"
-        '
-        'maininc_chi_edu_year_text3
-        '
-        Me.maininc_chi_edu_year_text3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_3BindingSource, "sch_status_grade", True))
-        Me.maininc_chi_edu_year_text3.Location = New System.Drawing.Point(387, 8)
-        Me.maininc_chi_edu_year_text3.Name = "maininc_chi_edu_year_text3"
-        Me.maininc_chi_edu_year_text3.Size = New System.Drawing.Size(20, 12)
-        Me.maininc_chi_edu_year_text3.TabIndex = 2
-        '
-        'maininc_chi_edu_status_label3
-        '
-        Me.maininc_chi_edu_status_label3.AutoSize = True
-        Me.maininc_chi_edu_status_label3.Location = New System.Drawing.Point(229, 8)
-        Me.maininc_chi_edu_status_label3.Name = "maininc_chi_edu_status_label3"
-        Me.maininc_chi_edu_status_label3.Size = New System.Drawing.Size(50, 12)
-        Me.maininc_chi_edu_status_label3.TabIndex = 3
-        Me.maininc_chi_edu_status_label3.Text = "就学状況"
-        '
-        'maininc_chi_edu_status_combo3
-        '
-        Me.maininc_chi_edu_status_combo3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_3BindingSource, "sch_status_mno", True))
-        Me.maininc_chi_edu_status_combo3.Location = New System.Drawing.Point(285, 8)
-        Me.maininc_chi_edu_status_combo3.Name = "maininc_chi_edu_status_combo3"
-        Me.maininc_chi_edu_status_combo3.Size = New System.Drawing.Size(60, 12)
-        Me.maininc_chi_edu_status_combo3.TabIndex = 4
-        '
-        'maininc_chi_edu_fs_age_label3
-        '
-        Me.maininc_chi_edu_fs_age_label3.AutoSize = True
-        Me.maininc_chi_edu_fs_age_label3.Location = New System.Drawing.Point(183, 8)
-        Me.maininc_chi_edu_fs_age_label3.Name = "maininc_chi_edu_fs_age_label3"
-        Me.maininc_chi_edu_fs_age_label3.Size = New System.Drawing.Size(40, 12)
-        Me.maininc_chi_edu_fs_age_label3.TabIndex = 5
-        '
-        'maininc_chi_edu_age_label3
-        '
-        Me.maininc_chi_edu_age_label3.AutoSize = True
-        Me.maininc_chi_edu_age_label3.Location = New System.Drawing.Point(147, 8)
-        Me.maininc_chi_edu_age_label3.Name = "maininc_chi_edu_age_label3"
-        Me.maininc_chi_edu_age_label3.Size = New System.Drawing.Size(30, 12)
-        Me.maininc_chi_edu_age_label3.TabIndex = 6
-        Me.maininc_chi_edu_age_label3.Text = "年齢"
-        '
-        'maininc_chi_edu_fsno_label3
-        '
-        Me.maininc_chi_edu_fsno_label3.AutoSize = True
-        Me.maininc_chi_edu_fsno_label3.Location = New System.Drawing.Point(5, 8)
-        Me.maininc_chi_edu_fsno_label3.Name = "maininc_chi_edu_fsno_label3"
-        Me.maininc_chi_edu_fsno_label3.Size = New System.Drawing.Size(40, 12)
-        Me.maininc_chi_edu_fsno_label3.TabIndex = 7
-        Me.maininc_chi_edu_fsno_label3.Text = "お子様"
-        '
-        'maininc_chi_edu_fsno_text3
-        '
-        Me.maininc_chi_edu_fsno_text3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_3BindingSource, "child_edu_fs_no", True))
-        Me.maininc_chi_edu_fsno_text3.Location = New System.Drawing.Point(51, 8)
-        Me.maininc_chi_edu_fsno_text3.Name = "maininc_chi_edu_fsno_text3"
-        Me.maininc_chi_edu_fsno_text3.Size = New System.Drawing.Size(90, 12)
-        Me.maininc_chi_edu_fsno_text3.TabIndex = 8
-        '
-        'maininc_chi_edu_school_val_panel3
-        '
-        Me.maininc_chi_edu_school_val_panel3.Controls.Add(Me.maininc_chi_edu_college_school_val3)
-        Me.maininc_chi_edu_school_val_panel3.Controls.Add(Me.maininc_chi_edu_kind_school_val3)
-        Me.maininc_chi_edu_school_val_panel3.Controls.Add(Me.maininc_chi_edu_colleges_val_label3)
-        Me.maininc_chi_edu_school_val_panel3.Controls.Add(Me.maininc_chi_edu_college_val_det_btn3)
-        Me.maininc_chi_edu_school_val_panel3.Controls.Add(Me.maininc_chi_edu_college_val_label3)
-        Me.maininc_chi_edu_school_val_panel3.Controls.Add(Me.maininc_chi_edu_high_val_det_btn3)
-        Me.maininc_chi_edu_school_val_panel3.Controls.Add(Me.maininc_chi_edu_high_val_label3)
-        Me.maininc_chi_edu_school_val_panel3.Controls.Add(Me.maininc_chi_edu_mid_val_det_btn3)
-        Me.maininc_chi_edu_school_val_panel3.Controls.Add(Me.maininc_chi_edu_mid_val_label3)
-        Me.maininc_chi_edu_school_val_panel3.Controls.Add(Me.maininc_chi_edu_ele_val_det_btn3)
-        Me.maininc_chi_edu_school_val_panel3.Controls.Add(Me.maininc_chi_edu_ele_val_label3)
-        Me.maininc_chi_edu_school_val_panel3.Controls.Add(Me.maininc_chi_edu_kind_val_det_btn3)
-        Me.maininc_chi_edu_school_val_panel3.Controls.Add(Me.maininc_chi_edu_kind_val_label3)
-        Me.maininc_chi_edu_school_val_panel3.Controls.Add(Me.maininc_chi_edu_school_val_label3)
-        Me.maininc_chi_edu_school_val_panel3.Controls.Add(Me.maininc_chi_edu_all_val_label3)
-        Me.maininc_chi_edu_school_val_panel3.Controls.Add(Me.maininc_chi_edu_ele_school_val3)
-        Me.maininc_chi_edu_school_val_panel3.Controls.Add(Me.maininc_chi_edu_mid_school_val3)
-        Me.maininc_chi_edu_school_val_panel3.Controls.Add(Me.maininc_chi_edu_high_school_val3)
-        Me.maininc_chi_edu_school_val_panel3.Controls.Add(Me.maininc_chi_edu_school_test_val_btn3)
-        Me.maininc_chi_edu_school_val_panel3.Location = New System.Drawing.Point(3, 74)
-        Me.maininc_chi_edu_school_val_panel3.Name = "maininc_chi_edu_school_val_panel3"
-        Me.maininc_chi_edu_school_val_panel3.Size = New System.Drawing.Size(845, 46)
-        Me.maininc_chi_edu_school_val_panel3.TabIndex = 9
-        '
-        'maininc_chi_edu_college_school_val3
-        '
-        Me.maininc_chi_edu_college_school_val3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_3BindingSource, "univ_school_val", True))
-        Me.maininc_chi_edu_college_school_val3.Location = New System.Drawing.Point(510, 19)
-        Me.maininc_chi_edu_college_school_val3.Name = "maininc_chi_edu_college_school_val3"
-        Me.maininc_chi_edu_college_school_val3.Size = New System.Drawing.Size(58, 19)
-        Me.maininc_chi_edu_college_school_val3.TabIndex = 0
-        '
-        'maininc_chi_edu_kind_school_val3
-        '
-        Me.maininc_chi_edu_kind_school_val3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_3BindingSource, "kind_school_val", True))
-        Me.maininc_chi_edu_kind_school_val3.Location = New System.Drawing.Point(70, 19)
-        Me.maininc_chi_edu_kind_school_val3.Name = "maininc_chi_edu_kind_school_val3"
-        Me.maininc_chi_edu_kind_school_val3.Size = New System.Drawing.Size(58, 19)
-        Me.maininc_chi_edu_kind_school_val3.TabIndex = 1
-        '
-        'maininc_chi_edu_colleges_val_label3
-        '
-        Me.maininc_chi_edu_colleges_val_label3.AutoSize = True
-        Me.maininc_chi_edu_colleges_val_label3.Location = New System.Drawing.Point(620, 3)
-        Me.maininc_chi_edu_colleges_val_label3.Name = "maininc_chi_edu_colleges_val_label3"
-        Me.maininc_chi_edu_colleges_val_label3.Size = New System.Drawing.Size(100, 12)
-        Me.maininc_chi_edu_colleges_val_label3.TabIndex = 2
-        Me.maininc_chi_edu_colleges_val_label3.Text = "大学等"
-        '
-        'maininc_chi_edu_college_val_det_btn3
-        '
-        Me.maininc_chi_edu_college_val_det_btn3.Location = New System.Drawing.Point(570, 18)
-        Me.maininc_chi_edu_college_val_det_btn3.Name = "maininc_chi_edu_college_val_det_btn3"
-        Me.maininc_chi_edu_college_val_det_btn3.Size = New System.Drawing.Size(40, 21)
-        Me.maininc_chi_edu_college_val_det_btn3.TabIndex = 3
-        Me.maininc_chi_edu_college_val_det_btn3.Text = "詳細"
-        Me.maininc_chi_edu_college_val_det_btn3.UseVisualStyleBackColor = True
-        '
-        'maininc_chi_edu_college_val_label3
-        '
-        Me.maininc_chi_edu_college_val_label3.AutoSize = True
-        Me.maininc_chi_edu_college_val_label3.Location = New System.Drawing.Point(510, 3)
-        Me.maininc_chi_edu_college_val_label3.Name = "maininc_chi_edu_college_val_label3"
-        Me.maininc_chi_edu_college_val_label3.Size = New System.Drawing.Size(100, 12)
-        Me.maininc_chi_edu_college_val_label3.TabIndex = 4
-        Me.maininc_chi_edu_college_val_label3.Text = "大学"
-        '
-        'maininc_chi_edu_high_val_det_btn3
-        '
-        Me.maininc_chi_edu_high_val_det_btn3.Location = New System.Drawing.Point(460, 18)
-        Me.maininc_chi_edu_high_val_det_btn3.Name = "maininc_chi_edu_high_val_det_btn3"
-        Me.maininc_chi_edu_high_val_det_btn3.Size = New System.Drawing.Size(40, 21)
-        Me.maininc_chi_edu_high_val_det_btn3.TabIndex = 5
-        Me.maininc_chi_edu_high_val_det_btn3.Text = "詳細"
-        Me.maininc_chi_edu_high_val_det_btn3.UseVisualStyleBackColor = True
-        '
-        'maininc_chi_edu_high_val_label3
-        '
-        Me.maininc_chi_edu_high_val_label3.AutoSize = True
-        Me.maininc_chi_edu_high_val_label3.Location = New System.Drawing.Point(400, 3)
-        Me.maininc_chi_edu_high_val_label3.Name = "maininc_chi_edu_high_val_label3"
-        Me.maininc_chi_edu_high_val_label3.Size = New System.Drawing.Size(100, 12)
-        Me.maininc_chi_edu_high_val_label3.TabIndex = 6
-        Me.maininc_chi_edu_high_val_label3.Text = "高校"
-        '
-        'maininc_chi_edu_mid_val_det_btn3
-        '
-        Me.maininc_chi_edu_mid_val_det_btn3.Location = New System.Drawing.Point(350, 18)
-        Me.maininc_chi_edu_mid_val_det_btn3.Name = "maininc_chi_edu_mid_val_det_btn3"
-        Me.maininc_chi_edu_mid_val_det_btn3.Size = New System.Drawing.Size(40, 21)
-        Me.maininc_chi_edu_mid_val_det_btn3.TabIndex = 7
-        Me.maininc_chi_edu_mid_val_det_btn3.Text = "詳細"
-        Me.maininc_chi_edu_mid_val_det_btn3.UseVisualStyleBackColor = True
-        '
-        'maininc_chi_edu_mid_val_label3
-        '
-        Me.maininc_chi_edu_mid_val_label3.AutoSize = True
-        Me.maininc_chi_edu_mid_val_label3.Location = New System.Drawing.Point(290, 3)
-        Me.maininc_chi_edu_mid_val_label3.Name = "maininc_chi_edu_mid_val_label3"
-        Me.maininc_chi_edu_mid_val_label3.Size = New System.Drawing.Size(100, 12)
-        Me.maininc_chi_edu_mid_val_label3.TabIndex = 8
-        Me.maininc_chi_edu_mid_val_label3.Text = "中学校"
-        '
-        'maininc_chi_edu_ele_val_det_btn3
-        '
-        Me.maininc_chi_edu_ele_val_det_btn3.Location = New System.Drawing.Point(240, 18)
-        Me.maininc_chi_edu_ele_val_det_btn3.Name = "maininc_chi_edu_ele_val_det_btn3"
-        Me.maininc_chi_edu_ele_val_det_btn3.Size = New System.Drawing.Size(40, 21)
-        Me.maininc_chi_edu_ele_val_det_btn3.TabIndex = 9
-        Me.maininc_chi_edu_ele_val_det_btn3.Text = "詳細"
-        Me.maininc_chi_edu_ele_val_det_btn3.UseVisualStyleBackColor = True
-        '
-        'maininc_chi_edu_ele_val_label3
-        '
-        Me.maininc_chi_edu_ele_val_label3.AutoSize = True
-        Me.maininc_chi_edu_ele_val_label3.Location = New System.Drawing.Point(180, 3)
-        Me.maininc_chi_edu_ele_val_label3.Name = "maininc_chi_edu_ele_val_label3"
-        Me.maininc_chi_edu_ele_val_label3.Size = New System.Drawing.Size(100, 12)
-        Me.maininc_chi_edu_ele_val_label3.TabIndex = 10
-        Me.maininc_chi_edu_ele_val_label3.Text = "小学校"
-        '
-        'maininc_chi_edu_kind_val_det_btn3
-        '
-        Me.maininc_chi_edu_kind_val_det_btn3.Location = New System.Drawing.Point(130, 18)
-        Me.maininc_chi_edu_kind_val_det_btn3.Name = "maininc_chi_edu_kind_val_det_btn3"
-        Me.maininc_chi_edu_kind_val_det_btn3.Size = New System.Drawing.Size(40, 21)
-        Me.maininc_chi_edu_kind_val_det_btn3.TabIndex = 11
-        Me.maininc_chi_edu_kind_val_det_btn3.Text = "詳細"
-        Me.maininc_chi_edu_kind_val_det_btn3.UseVisualStyleBackColor = True
-        '
-        'maininc_chi_edu_kind_val_label3
-        '
-        Me.maininc_chi_edu_kind_val_label3.AutoSize = True
-        Me.maininc_chi_edu_kind_val_label3.Location = New System.Drawing.Point(70, 3)
-        Me.maininc_chi_edu_kind_val_label3.Name = "maininc_chi_edu_kind_val_label3"
-        Me.maininc_chi_edu_kind_val_label3.Size = New System.Drawing.Size(100, 12)
-        Me.maininc_chi_edu_kind_val_label3.TabIndex = 12
-        Me.maininc_chi_edu_kind_val_label3.Text = "幼稚園"
-        '
-        'maininc_chi_edu_school_val_label3
-        '
-        Me.maininc_chi_edu_school_val_label3.AutoSize = True
-        Me.maininc_chi_edu_school_val_label3.Location = New System.Drawing.Point(5, 24)
-        Me.maininc_chi_edu_school_val_label3.Name = "maininc_chi_edu_school_val_label3"
-        Me.maininc_chi_edu_school_val_label3.Size = New System.Drawing.Size(60, 12)
-        Me.maininc_chi_edu_school_val_label3.TabIndex = 13
-        Me.maininc_chi_edu_school_val_label3.Text = "教育費"
-        '
-        'maininc_chi_edu_all_val_label3
-        '
-        Me.maininc_chi_edu_all_val_label3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_3BindingSource, "all_val", True))
-        Me.maininc_chi_edu_all_val_label3.Location = New System.Drawing.Point(3, 17)
-        Me.maininc_chi_edu_all_val_label3.Name = "maininc_chi_edu_all_val_label3"
-        Me.maininc_chi_edu_all_val_label3.Size = New System.Drawing.Size(80, 12)
-        Me.maininc_chi_edu_all_val_label3.TabIndex = 14
-        '
-        'maininc_chi_edu_ele_school_val3
-        '
-        Me.maininc_chi_edu_ele_school_val3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_3BindingSource, "ele_school_val", True))
-        Me.maininc_chi_edu_ele_school_val3.Location = New System.Drawing.Point(180, 19)
-        Me.maininc_chi_edu_ele_school_val3.Name = "maininc_chi_edu_ele_school_val3"
-        Me.maininc_chi_edu_ele_school_val3.Size = New System.Drawing.Size(58, 19)
-        Me.maininc_chi_edu_ele_school_val3.TabIndex = 15
-        '
-        'maininc_chi_edu_mid_school_val3
-        '
-        Me.maininc_chi_edu_mid_school_val3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_3BindingSource, "mid_school_val", True))
-        Me.maininc_chi_edu_mid_school_val3.Location = New System.Drawing.Point(290, 19)
-        Me.maininc_chi_edu_mid_school_val3.Name = "maininc_chi_edu_mid_school_val3"
-        Me.maininc_chi_edu_mid_school_val3.Size = New System.Drawing.Size(58, 19)
-        Me.maininc_chi_edu_mid_school_val3.TabIndex = 16
-        '
-        'maininc_chi_edu_high_school_val3
-        '
-        Me.maininc_chi_edu_high_school_val3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_3BindingSource, "high_school_val", True))
-        Me.maininc_chi_edu_high_school_val3.Location = New System.Drawing.Point(400, 19)
-        Me.maininc_chi_edu_high_school_val3.Name = "maininc_chi_edu_high_school_val3"
-        Me.maininc_chi_edu_high_school_val3.Size = New System.Drawing.Size(58, 19)
-        Me.maininc_chi_edu_high_school_val3.TabIndex = 17
-        '
-        'maininc_chi_edu_school_test_val_btn3
-        '
-        Me.maininc_chi_edu_school_test_val_btn3.Location = New System.Drawing.Point(620, 17)
-        Me.maininc_chi_edu_school_test_val_btn3.Name = "maininc_chi_edu_school_test_val_btn3"
-        Me.maininc_chi_edu_school_test_val_btn3.Size = New System.Drawing.Size(100, 23)
-        Me.maininc_chi_edu_school_test_val_btn3.TabIndex = 18
-        Me.maininc_chi_edu_school_test_val_btn3.Text = "教育費参考資料"
-        Me.maininc_chi_edu_school_test_val_btn3.UseVisualStyleBackColor = True
-        '
-        'maininc_chi_edu_school_type_panel3
-        '
-        Me.maininc_chi_edu_school_type_panel3.Controls.Add(Me.maininc_chi_edu_area_mno3)
-        Me.maininc_chi_edu_school_type_panel3.Controls.Add(Me.maininc_chi_edu_area_label3)
-        Me.maininc_chi_edu_school_type_panel3.Controls.Add(Me.maininc_chi_edu_study_mno3)
-        Me.maininc_chi_edu_school_type_panel3.Controls.Add(Me.maininc_chi_edu_colleges_label3)
-        Me.maininc_chi_edu_school_type_panel3.Controls.Add(Me.maininc_chi_edu_college_mno3)
-        Me.maininc_chi_edu_school_type_panel3.Controls.Add(Me.maininc_chi_edu_high_school_mno3)
-        Me.maininc_chi_edu_school_type_panel3.Controls.Add(Me.maininc_chi_edu_mid_school_mno3)
-        Me.maininc_chi_edu_school_type_panel3.Controls.Add(Me.maininc_chi_edu_ele_school_mno3)
-        Me.maininc_chi_edu_school_type_panel3.Controls.Add(Me.maininc_chi_edu_kind_school_mno3)
-        Me.maininc_chi_edu_school_type_panel3.Controls.Add(Me.maininc_chi_edu_school_type_label3)
-        Me.maininc_chi_edu_school_type_panel3.Controls.Add(Me.maininc_chi_edu_college_label3)
-        Me.maininc_chi_edu_school_type_panel3.Controls.Add(Me.maininc_chi_edu_high_school_label3)
-        Me.maininc_chi_edu_school_type_panel3.Controls.Add(Me.maininc_chi_edu_mid_school_label3)
-        Me.maininc_chi_edu_school_type_panel3.Controls.Add(Me.maininc_chi_edu_ele_school_label3)
-        Me.maininc_chi_edu_school_type_panel3.Controls.Add(Me.maininc_chi_edu_kind_school_label3)
-        Me.maininc_chi_edu_school_type_panel3.Location = New System.Drawing.Point(3, 26)
-        Me.maininc_chi_edu_school_type_panel3.Name = "maininc_chi_edu_school_type_panel3"
-        Me.maininc_chi_edu_school_type_panel3.Size = New System.Drawing.Size(941, 46)
-        Me.maininc_chi_edu_school_type_panel3.TabIndex = 10
-        '
-        'maininc_chi_edu_area_mno3
-        '
-        Me.maininc_chi_edu_area_mno3.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_3BindingSource, "area_mno", True))
-        Me.maininc_chi_edu_area_mno3.DataSource = Me.Areamst23BindingSource
-        Me.maininc_chi_edu_area_mno3.DisplayMember = "area_name"
-        Me.maininc_chi_edu_area_mno3.FormattingEnabled = True
-        Me.maininc_chi_edu_area_mno3.Location = New System.Drawing.Point(730, 19)
-        Me.maininc_chi_edu_area_mno3.Name = "maininc_chi_edu_area_mno3"
-        Me.maininc_chi_edu_area_mno3.Size = New System.Drawing.Size(100, 20)
-        Me.maininc_chi_edu_area_mno3.TabIndex = 0
-        Me.maininc_chi_edu_area_mno3.ValueMember = "area_name"
-        '
-        'maininc_chi_edu_area_label3
-        '
-        Me.maininc_chi_edu_area_label3.AutoSize = True
-        Me.maininc_chi_edu_area_label3.Location = New System.Drawing.Point(730, 3)
-        Me.maininc_chi_edu_area_label3.Name = "maininc_chi_edu_area_label3"
-        Me.maininc_chi_edu_area_label3.Size = New System.Drawing.Size(100, 12)
-        Me.maininc_chi_edu_area_label3.TabIndex = 1
-        Me.maininc_chi_edu_area_label3.Text = "住まい"
-        '
-        'maininc_chi_edu_study_mno3
-        '
-        Me.maininc_chi_edu_study_mno3.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_3BindingSource, "study_mno", True))
-        Me.maininc_chi_edu_study_mno3.DataSource = Me.Studymst23BindingSource
-        Me.maininc_chi_edu_study_mno3.DisplayMember = "study_name"
-        Me.maininc_chi_edu_study_mno3.FormattingEnabled = True
-        Me.maininc_chi_edu_study_mno3.Location = New System.Drawing.Point(620, 19)
-        Me.maininc_chi_edu_study_mno3.Name = "maininc_chi_edu_study_mno3"
-        Me.maininc_chi_edu_study_mno3.Size = New System.Drawing.Size(100, 20)
-        Me.maininc_chi_edu_study_mno3.TabIndex = 2
-        Me.maininc_chi_edu_study_mno3.ValueMember = "study_name"
-        '
-        'maininc_chi_edu_colleges_label3
-        '
-        Me.maininc_chi_edu_colleges_label3.AutoSize = True
-        Me.maininc_chi_edu_colleges_label3.Location = New System.Drawing.Point(620, 3)
-        Me.maininc_chi_edu_colleges_label3.Name = "maininc_chi_edu_colleges_label3"
-        Me.maininc_chi_edu_colleges_label3.Size = New System.Drawing.Size(100, 12)
-        Me.maininc_chi_edu_colleges_label3.TabIndex = 3
-        Me.maininc_chi_edu_colleges_label3.Text = "学部"
-        '
-        'maininc_chi_edu_college_mno3
-        '
-        Me.maininc_chi_edu_college_mno3.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_3BindingSource, "collenge_mno", True))
-        Me.maininc_chi_edu_college_mno3.DataSource = Me.Collengemst23BindingSource
-        Me.maininc_chi_edu_college_mno3.DisplayMember = "collenge_name"
-        Me.maininc_chi_edu_college_mno3.FormattingEnabled = True
-        Me.maininc_chi_edu_college_mno3.Location = New System.Drawing.Point(510, 19)
-        Me.maininc_chi_edu_college_mno3.Name = "maininc_chi_edu_college_mno3"
-        Me.maininc_chi_edu_college_mno3.Size = New System.Drawing.Size(100, 20)
-        Me.maininc_chi_edu_college_mno3.TabIndex = 4
-        Me.maininc_chi_edu_college_mno3.ValueMember = "collenge_name"
-        '
-        'maininc_chi_edu_high_school_mno3
-        '
-        Me.maininc_chi_edu_high_school_mno3.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_3BindingSource, "high_school_mno", True))
-        Me.maininc_chi_edu_high_school_mno3.DataSource = Me.Schoolmstmi2BindingSource
-        Me.maininc_chi_edu_high_school_mno3.DisplayMember = "school_name"
-        Me.maininc_chi_edu_high_school_mno3.FormattingEnabled = True
-        Me.maininc_chi_edu_high_school_mno3.Location = New System.Drawing.Point(400, 19)
-        Me.maininc_chi_edu_high_school_mno3.Name = "maininc_chi_edu_high_school_mno3"
-        Me.maininc_chi_edu_high_school_mno3.Size = New System.Drawing.Size(100, 20)
-        Me.maininc_chi_edu_high_school_mno3.TabIndex = 5
-        Me.maininc_chi_edu_high_school_mno3.ValueMember = "school_name"
-        '
-        'maininc_chi_edu_mid_school_mno3
-        '
-        Me.maininc_chi_edu_mid_school_mno3.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_3BindingSource, "mid_school_mno", True))
-        Me.maininc_chi_edu_mid_school_mno3.DataSource = Me.Schoolmstmi21BindingSource
-        Me.maininc_chi_edu_mid_school_mno3.DisplayMember = "school_name"
-        Me.maininc_chi_edu_mid_school_mno3.FormattingEnabled = True
-        Me.maininc_chi_edu_mid_school_mno3.Location = New System.Drawing.Point(290, 19)
-        Me.maininc_chi_edu_mid_school_mno3.Name = "maininc_chi_edu_mid_school_mno3"
-        Me.maininc_chi_edu_mid_school_mno3.Size = New System.Drawing.Size(100, 20)
-        Me.maininc_chi_edu_mid_school_mno3.TabIndex = 6
-        Me.maininc_chi_edu_mid_school_mno3.ValueMember = "school_name"
-        '
-        'maininc_chi_edu_ele_school_mno3
-        '
-        Me.maininc_chi_edu_ele_school_mno3.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_3BindingSource, "ele_school_mno", True))
-        Me.maininc_chi_edu_ele_school_mno3.DataSource = Me.Schoolmstmi22BindingSource
-        Me.maininc_chi_edu_ele_school_mno3.DisplayMember = "school_name"
-        Me.maininc_chi_edu_ele_school_mno3.FormattingEnabled = True
-        Me.maininc_chi_edu_ele_school_mno3.Location = New System.Drawing.Point(180, 19)
-        Me.maininc_chi_edu_ele_school_mno3.Name = "maininc_chi_edu_ele_school_mno3"
-        Me.maininc_chi_edu_ele_school_mno3.Size = New System.Drawing.Size(100, 20)
-        Me.maininc_chi_edu_ele_school_mno3.TabIndex = 7
-        Me.maininc_chi_edu_ele_school_mno3.ValueMember = "school_name"
-        '
-        'maininc_chi_edu_kind_school_mno3
-        '
-        Me.maininc_chi_edu_kind_school_mno3.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_3BindingSource, "kind_school_mno", True))
-        Me.maininc_chi_edu_kind_school_mno3.DataSource = Me.Schoolmstmi23BindingSource
-        Me.maininc_chi_edu_kind_school_mno3.DisplayMember = "school_name"
-        Me.maininc_chi_edu_kind_school_mno3.FormattingEnabled = True
-        Me.maininc_chi_edu_kind_school_mno3.Location = New System.Drawing.Point(70, 19)
-        Me.maininc_chi_edu_kind_school_mno3.Name = "maininc_chi_edu_kind_school_mno3"
-        Me.maininc_chi_edu_kind_school_mno3.Size = New System.Drawing.Size(100, 20)
-        Me.maininc_chi_edu_kind_school_mno3.TabIndex = 8
-        Me.maininc_chi_edu_kind_school_mno3.ValueMember = "school_name"
-        '
-        'maininc_chi_edu_school_type_label3
-        '
-        Me.maininc_chi_edu_school_type_label3.AutoSize = True
-        Me.maininc_chi_edu_school_type_label3.Location = New System.Drawing.Point(5, 24)
-        Me.maininc_chi_edu_school_type_label3.Name = "maininc_chi_edu_school_type_label3"
-        Me.maininc_chi_edu_school_type_label3.Size = New System.Drawing.Size(60, 12)
-        Me.maininc_chi_edu_school_type_label3.TabIndex = 9
-        Me.maininc_chi_edu_school_type_label3.Text = "学校種別"
-        '
-        'maininc_chi_edu_college_label3
-        '
-        Me.maininc_chi_edu_college_label3.AutoSize = True
-        Me.maininc_chi_edu_college_label3.Location = New System.Drawing.Point(510, 3)
-        Me.maininc_chi_edu_college_label3.Name = "maininc_chi_edu_college_label3"
-        Me.maininc_chi_edu_college_label3.Size = New System.Drawing.Size(100, 12)
-        Me.maininc_chi_edu_college_label3.TabIndex = 10
-        Me.maininc_chi_edu_college_label3.Text = "大学"
-        '
-        'maininc_chi_edu_high_school_label3
-        '
-        Me.maininc_chi_edu_high_school_label3.AutoSize = True
-        Me.maininc_chi_edu_high_school_label3.Location = New System.Drawing.Point(400, 3)
-        Me.maininc_chi_edu_high_school_label3.Name = "maininc_chi_edu_high_school_label3"
-        Me.maininc_chi_edu_high_school_label3.Size = New System.Drawing.Size(100, 12)
-        Me.maininc_chi_edu_high_school_label3.TabIndex = 11
-        Me.maininc_chi_edu_high_school_label3.Text = "高校"
-        '
-        'maininc_chi_edu_mid_school_label3
-        '
-        Me.maininc_chi_edu_mid_school_label3.AutoSize = True
-        Me.maininc_chi_edu_mid_school_label3.Location = New System.Drawing.Point(290, 3)
-        Me.maininc_chi_edu_mid_school_label3.Name = "maininc_chi_edu_mid_school_label3"
-        Me.maininc_chi_edu_mid_school_label3.Size = New System.Drawing.Size(100, 12)
-        Me.maininc_chi_edu_mid_school_label3.TabIndex = 12
-        Me.maininc_chi_edu_mid_school_label3.Text = "中学校"
-        '
-        'maininc_chi_edu_ele_school_label3
-        '
-        Me.maininc_chi_edu_ele_school_label3.AutoSize = True
-        Me.maininc_chi_edu_ele_school_label3.Location = New System.Drawing.Point(180, 3)
-        Me.maininc_chi_edu_ele_school_label3.Name = "maininc_chi_edu_ele_school_label3"
-        Me.maininc_chi_edu_ele_school_label3.Size = New System.Drawing.Size(100, 12)
-        Me.maininc_chi_edu_ele_school_label3.TabIndex = 13
-        Me.maininc_chi_edu_ele_school_label3.Text = "小学校"
-        '
-        'maininc_chi_edu_kind_school_label3
-        '
-        Me.maininc_chi_edu_kind_school_label3.AutoSize = True
-        Me.maininc_chi_edu_kind_school_label3.Location = New System.Drawing.Point(70, 3)
-        Me.maininc_chi_edu_kind_school_label3.Name = "maininc_chi_edu_kind_school_label3"
-        Me.maininc_chi_edu_kind_school_label3.Size = New System.Drawing.Size(100, 12)
-        Me.maininc_chi_edu_kind_school_label3.TabIndex = 14
-        Me.maininc_chi_edu_kind_school_label3.Text = "幼稚園"
-        '
-        'maininc_chi_edu_all_val_panel3
-        '
-        Me.maininc_chi_edu_all_val_panel3.Controls.Add(Me.maininc_chi_edu_all_vals_label3)
-        Me.maininc_chi_edu_all_val_panel3.Controls.Add(Me.maininc_chi_edu_all_upval_label3)
-        Me.maininc_chi_edu_all_val_panel3.Location = New System.Drawing.Point(851, 74)
-        Me.maininc_chi_edu_all_val_panel3.Name = "maininc_chi_edu_all_val_panel3"
-        Me.maininc_chi_edu_all_val_panel3.Size = New System.Drawing.Size(91, 46)
-        Me.maininc_chi_edu_all_val_panel3.TabIndex = 11
-        '
-        'maininc_chi_edu_all_vals_label3
-        '
-        Me.maininc_chi_edu_all_vals_label3.AutoSize = True
-        Me.maininc_chi_edu_all_vals_label3.Location = New System.Drawing.Point(3, 3)
-        Me.maininc_chi_edu_all_vals_label3.Name = "maininc_chi_edu_all_vals_label3"
-        Me.maininc_chi_edu_all_vals_label3.Size = New System.Drawing.Size(60, 12)
-        Me.maininc_chi_edu_all_vals_label3.TabIndex = 0
-        Me.maininc_chi_edu_all_vals_label3.Text = "合計金額"
-        '
-        'maininc_chi_edu_all_upval_label3
-        '
-        Me.maininc_chi_edu_all_upval_label3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_3BindingSource, "upall_val", True))
-        Me.maininc_chi_edu_all_upval_label3.Location = New System.Drawing.Point(3, 30)
-        Me.maininc_chi_edu_all_upval_label3.Name = "maininc_chi_edu_all_upval_label3"
-        Me.maininc_chi_edu_all_upval_label3.Size = New System.Drawing.Size(80, 12)
-        Me.maininc_chi_edu_all_upval_label3.TabIndex = 1
-        '
-        'maininc_chi_edu2
-        '
-        Me.maininc_chi_edu2.Controls.Add(Me.maininc_chi_edu_grade_label2)
-        Me.maininc_chi_edu2.Controls.Add(Me.maininc_chi_edu_year_label2)
-        Me.maininc_chi_edu2.Controls.Add(Me.maininc_chi_edu_year_text2)
-        Me.maininc_chi_edu2.Controls.Add(Me.maininc_chi_edu_status_label2)
-        Me.maininc_chi_edu2.Controls.Add(Me.maininc_chi_edu_status_combo2)
-        Me.maininc_chi_edu2.Controls.Add(Me.maininc_chi_edu_fs_age_label2)
-        Me.maininc_chi_edu2.Controls.Add(Me.maininc_chi_edu_age_label2)
-        Me.maininc_chi_edu2.Controls.Add(Me.maininc_chi_edu_fsno_label2)
-        Me.maininc_chi_edu2.Controls.Add(Me.maininc_chi_edu_fsno_text2)
-        Me.maininc_chi_edu2.Controls.Add(Me.maininc_chi_edu_school_val_panel2)
-        Me.maininc_chi_edu2.Controls.Add(Me.maininc_chi_edu_school_type_panel2)
-        Me.maininc_chi_edu2.Controls.Add(Me.maininc_chi_edu_all_val_panel2)
-        Me.maininc_chi_edu2.Location = New System.Drawing.Point(6, 806)
-        Me.maininc_chi_edu2.Name = "maininc_chi_edu2"
-        Me.maininc_chi_edu2.Size = New System.Drawing.Size(951, 124)
-        Me.maininc_chi_edu2.TabIndex = 8
-        '
-        'maininc_chi_edu_grade_label2
-        '
-        Me.maininc_chi_edu_grade_label2.AutoSize = True
-        Me.maininc_chi_edu_grade_label2.Location = New System.Drawing.Point(413, 8)
-        Me.maininc_chi_edu_grade_label2.Name = "maininc_chi_edu_grade_label2"
-        Me.maininc_chi_edu_grade_label2.Size = New System.Drawing.Size(30, 12)
-        Me.maininc_chi_edu_grade_label2.TabIndex = 0
-        Me.maininc_chi_edu_grade_label2.Text = "年生"
-        '
-        'maininc_chi_edu_year_label2
-        '
-        Me.maininc_chi_edu_year_label2.AutoSize = True
-        Me.maininc_chi_edu_year_label2.Location = New System.Drawing.Point(351, 8)
-        Me.maininc_chi_edu_year_label2.Name = "maininc_chi_edu_year_label2"
-        Me.maininc_chi_edu_year_label2.Size = New System.Drawing.Size(30, 12)
-        Me.maininc_chi_edu_year_label2.TabIndex = 1
-        Me.maininc_chi_edu_year_label2.Text = "学年"
-        '
-        'maininc_chi_edu_year_text2
-        '
-        Me.maininc_chi_edu_year_text2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_2BindingSource, "sch_status_grade", True))
-        Me.maininc_chi_edu_year_text2.Location = New System.Drawing.Point(387, 8)
-        Me.maininc_chi_edu_year_text2.Name = "maininc_chi_edu_year_text2"
-        Me.maininc_chi_edu_year_text2.Size = New System.Drawing.Size(20, 12)
-        Me.maininc_chi_edu_year_text2.TabIndex = 2
-        '
-        'maininc_chi_edu_status_label2
-        '
-        Me.maininc_chi_edu_status_label2.AutoSize = True
-        Me.maininc_chi_edu_status_label2.Location = New System.Drawing.Point(229, 8)
-        Me.maininc_chi_edu_status_label2.Name = "maininc_chi_edu_status_label2"
-        Me.maininc_chi_edu_status_label2.Size = New System.Drawing.Size(50, 12)
-        Me.maininc_chi_edu_status_label2.TabIndex = 3
-        Me.maininc_chi_edu_status_label2.Text = "就学状況"
-        '
-        'maininc_chi_edu_status_combo2
-        '
-        Me.maininc_chi_edu_status_combo2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_2BindingSource, "sch_status_mno", True))
-        Me.maininc_chi_edu_status_combo2.Location = New System.Drawing.Point(285, 8)
-        Me.maininc_chi_edu_status_combo2.Name = "maininc_chi_edu_status_combo2"
-        Me.maininc_chi_edu_status_combo2.Size = New System.Drawing.Size(60, 12)
-        Me.maininc_chi_edu_status_combo2.TabIndex = 4
-        '
-        'maininc_chi_edu_fs_age_label2
-        '
-        Me.maininc_chi_edu_fs_age_label2.AutoSize = True
-        Me.maininc_chi_edu_fs_age_label2.Location = New System.Drawing.Point(183, 8)
-        Me.maininc_chi_edu_fs_age_label2.Name = "maininc_chi_edu_fs_age_label2"
-        Me.maininc_chi_edu_fs_age_label2.Size = New System.Drawing.Size(40, 12)
-        Me.maininc_chi_edu_fs_age_label2.TabIndex = 5
-        '
-        'maininc_chi_edu_age_label2
-        '
-        Me.maininc_chi_edu_age_label2.AutoSize = True
-        Me.maininc_chi_edu_age_label2.Location = New System.Drawing.Point(147, 8)
-        Me.maininc_chi_edu_age_label2.Name = "maininc_chi_edu_age_label2"
-        Me.maininc_chi_edu_age_label2.Size = New System.Drawing.Size(30, 12)
-        Me.maininc_chi_edu_age_label2.TabIndex = 6
-        Me.maininc_chi_edu_age_label2.Text = "年齢"
-        '
-        'maininc_chi_edu_fsno_label2
-        '
-        Me.maininc_chi_edu_fsno_label2.AutoSize = True
-        Me.maininc_chi_edu_fsno_label2.Location = New System.Drawing.Point(5, 8)
-        Me.maininc_chi_edu_fsno_label2.Name = "maininc_chi_edu_fsno_label2"
-        Me.maininc_chi_edu_fsno_label2.Size = New System.Drawing.Size(40, 12)
-        Me.maininc_chi_edu_fsno_label2.TabIndex = 7
-        Me.maininc_chi_edu_fsno_label2.Text = "お子様"
-        '
-        'maininc_chi_edu_fsno_text2
-        '
-        Me.maininc_chi_edu_fsno_text2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_2BindingSource, "child_edu_fs_no", True))
-        Me.maininc_chi_edu_fsno_text2.Location = New System.Drawing.Point(51, 8)
-        Me.maininc_chi_edu_fsno_text2.Name = "maininc_chi_edu_fsno_text2"
-        Me.maininc_chi_edu_fsno_text2.Size = New System.Drawing.Size(90, 12)
-        Me.maininc_chi_edu_fsno_text2.TabIndex = 8
-        '
-        'maininc_chi_edu_school_val_panel2
-        '
-        Me.maininc_chi_edu_school_val_panel2.Controls.Add(Me.maininc_chi_edu_kind_school_val2)
-        Me.maininc_chi_edu_school_val_panel2.Controls.Add(Me.maininc_chi_edu_colleges_val_label2)
-        Me.maininc_chi_edu_school_val_panel2.Controls.Add(Me.maininc_chi_edu_college_val_det_btn2)
-        Me.maininc_chi_edu_school_val_panel2.Controls.Add(Me.maininc_chi_edu_college_val_label2)
-        Me.maininc_chi_edu_school_val_panel2.Controls.Add(Me.maininc_chi_edu_high_val_det_btn2)
-        Me.maininc_chi_edu_school_val_panel2.Controls.Add(Me.maininc_chi_edu_high_val_label2)
-        Me.maininc_chi_edu_school_val_panel2.Controls.Add(Me.maininc_chi_edu_mid_val_det_btn2)
-        Me.maininc_chi_edu_school_val_panel2.Controls.Add(Me.maininc_chi_edu_mid_val_label2)
-        Me.maininc_chi_edu_school_val_panel2.Controls.Add(Me.maininc_chi_edu_ele_val_det_btn2)
-        Me.maininc_chi_edu_school_val_panel2.Controls.Add(Me.maininc_chi_edu_ele_val_label2)
-        Me.maininc_chi_edu_school_val_panel2.Controls.Add(Me.maininc_chi_edu_kind_val_det_btn2)
-        Me.maininc_chi_edu_school_val_panel2.Controls.Add(Me.maininc_chi_edu_kind_val_label2)
-        Me.maininc_chi_edu_school_val_panel2.Controls.Add(Me.maininc_chi_edu_school_val_label2)
-        Me.maininc_chi_edu_school_val_panel2.Controls.Add(Me.maininc_chi_edu_all_val_label2)
-        Me.maininc_chi_edu_school_val_panel2.Controls.Add(Me.maininc_chi_edu_ele_school_val2)
-        Me.maininc_chi_edu_school_val_panel2.Controls.Add(Me.maininc_chi_edu_mid_school_val2)
-        Me.maininc_chi_edu_school_val_panel2.Controls.Add(Me.maininc_chi_edu_high_school_val2)
-        Me.maininc_chi_edu_school_val_panel2.Controls.Add(Me.maininc_chi_edu_college_school_val2)
-        Me.maininc_chi_edu_school_val_panel2.Controls.Add(Me.maininc_chi_edu_school_test_val_btn2)
-        Me.maininc_chi_edu_school_val_panel2.Location = New System.Drawing.Point(3, 74)
-        Me.maininc_chi_edu_school_val_panel2.Name = "maininc_chi_edu_school_val_panel2"
-        Me.maininc_chi_edu_school_val_panel2.Size = New System.Drawing.Size(845, 46)
-        Me.maininc_chi_edu_school_val_panel2.TabIndex = 9
-        '
-        'maininc_chi_edu_kind_school_val2
-        '
-        Me.maininc_chi_edu_kind_school_val2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_2BindingSource, "kind_school_val", True))
-        Me.maininc_chi_edu_kind_school_val2.Location = New System.Drawing.Point(70, 19)
-        Me.maininc_chi_edu_kind_school_val2.Name = "maininc_chi_edu_kind_school_val2"
-        Me.maininc_chi_edu_kind_school_val2.Size = New System.Drawing.Size(58, 19)
-        Me.maininc_chi_edu_kind_school_val2.TabIndex = 0
-        '
-        'maininc_chi_edu_colleges_val_label2
-        '
-        Me.maininc_chi_edu_colleges_val_label2.AutoSize = True
-        Me.maininc_chi_edu_colleges_val_label2.Location = New System.Drawing.Point(620, 3)
-        Me.maininc_chi_edu_colleges_val_label2.Name = "maininc_chi_edu_colleges_val_label2"
-        Me.maininc_chi_edu_colleges_val_label2.Size = New System.Drawing.Size(100, 12)
-        Me.maininc_chi_edu_colleges_val_label2.TabIndex = 1
-        Me.maininc_chi_edu_colleges_val_label2.Text = "大学等"
-        '
-        'maininc_chi_edu_college_val_det_btn2
-        '
-        Me.maininc_chi_edu_college_val_det_btn2.Location = New System.Drawing.Point(570, 18)
-        Me.maininc_chi_edu_college_val_det_btn2.Name = "maininc_chi_edu_college_val_det_btn2"
-        Me.maininc_chi_edu_college_val_det_btn2.Size = New System.Drawing.Size(40, 21)
-        Me.maininc_chi_edu_college_val_det_btn2.TabIndex = 2
-        Me.maininc_chi_edu_college_val_det_btn2.Text = "詳細"
-        Me.maininc_chi_edu_college_val_det_btn2.UseVisualStyleBackColor = True
-        '
-        'maininc_chi_edu_college_val_label2
-        '
-        Me.maininc_chi_edu_college_val_label2.AutoSize = True
-        Me.maininc_chi_edu_college_val_label2.Location = New System.Drawing.Point(510, 3)
-        Me.maininc_chi_edu_college_val_label2.Name = "maininc_chi_edu_college_val_label2"
-        Me.maininc_chi_edu_college_val_label2.Size = New System.Drawing.Size(100, 12)
-        Me.maininc_chi_edu_college_val_label2.TabIndex = 3
-        Me.maininc_chi_edu_college_val_label2.Text = "大学"
-        '
-        'maininc_chi_edu_high_val_det_btn2
-        '
-        Me.maininc_chi_edu_high_val_det_btn2.Location = New System.Drawing.Point(460, 18)
-        Me.maininc_chi_edu_high_val_det_btn2.Name = "maininc_chi_edu_high_val_det_btn2"
-        Me.maininc_chi_edu_high_val_det_btn2.Size = New System.Drawing.Size(40, 21)
-        Me.maininc_chi_edu_high_val_det_btn2.TabIndex = 4
-        Me.maininc_chi_edu_high_val_det_btn2.Text = "詳細"
-        Me.maininc_chi_edu_high_val_det_btn2.UseVisualStyleBackColor = True
-        '
-        'maininc_chi_edu_high_val_label2
-        '
-        Me.maininc_chi_edu_high_val_label2.AutoSize = True
-        Me.maininc_chi_edu_high_val_label2.Location = New System.Drawing.Point(400, 3)
-        Me.maininc_chi_edu_high_val_label2.Name = "maininc_chi_edu_high_val_label2"
-        Me.maininc_chi_edu_high_val_label2.Size = New System.Drawing.Size(100, 12)
-        Me.maininc_chi_edu_high_val_label2.TabIndex = 5
-        Me.maininc_chi_edu_high_val_label2.Text = "高校"
-        '
-        'maininc_chi_edu_mid_val_det_btn2
-        '
-        Me.maininc_chi_edu_mid_val_det_btn2.Location = New System.Drawing.Point(350, 18)
-        Me.maininc_chi_edu_mid_val_det_btn2.Name = "maininc_chi_edu_mid_val_det_btn2"
-        Me.maininc_chi_edu_mid_val_det_btn2.Size = New System.Drawing.Size(40, 21)
-        Me.maininc_chi_edu_mid_val_det_btn2.TabIndex = 6
-        Me.maininc_chi_edu_mid_val_det_btn2.Text = "詳細"
-        Me.maininc_chi_edu_mid_val_det_btn2.UseVisualStyleBackColor = True
-        '
-        'maininc_chi_edu_mid_val_label2
-        '
-        Me.maininc_chi_edu_mid_val_label2.AutoSize = True
-        Me.maininc_chi_edu_mid_val_label2.Location = New System.Drawing.Point(290, 3)
-        Me.maininc_chi_edu_mid_val_label2.Name = "maininc_chi_edu_mid_val_label2"
-        Me.maininc_chi_edu_mid_val_label2.Size = New System.Drawing.Size(100, 12)
-        Me.maininc_chi_edu_mid_val_label2.TabIndex = 7
-        Me.maininc_chi_edu_mid_val_label2.Text = "中学校"
-        '
-        'maininc_chi_edu_ele_val_det_btn2
-        '
-        Me.maininc_chi_edu_ele_val_det_btn2.Location = New System.Drawing.Point(240, 18)
-        Me.maininc_chi_edu_ele_val_det_btn2.Name = "maininc_chi_edu_ele_val_det_btn2"
-        Me.maininc_chi_edu_ele_val_det_btn2.Size = New System.Drawing.Size(40, 21)
-        Me.maininc_chi_edu_ele_val_det_btn2.TabIndex = 8
-        Me.maininc_chi_edu_ele_val_det_btn2.Text = "詳細"
-        Me.maininc_chi_edu_ele_val_det_btn2.UseVisualStyleBackColor = True
-        '
-        'maininc_chi_edu_ele_val_label2
-        '
-        Me.maininc_chi_edu_ele_val_label2.AutoSize = True
-        Me.maininc_chi_edu_ele_val_label2.Location = New System.Drawing.Point(180, 3)
-        Me.maininc_chi_edu_ele_val_label2.Name = "maininc_chi_edu_ele_val_label2"
-        Me.maininc_chi_edu_ele_val_label2.Size = New System.Drawing.Size(100, 12)
-        Me.maininc_chi_edu_ele_val_label2.TabIndex = 9
-        Me.maininc_chi_edu_ele_val_label2.Text = "小学校"
-        '
-        'maininc_chi_edu_kind_val_det_btn2
-        '
-        Me.maininc_chi_edu_kind_val_det_btn2.Location = New System.Drawing.Point(130, 18)
-        Me.maininc_chi_edu_kind_val_det_btn2.Name = "maininc_chi_edu_kind_val_det_btn2"
-        Me.maininc_chi_edu_kind_val_det_btn2.Size = New System.Drawing.Size(40, 21)
-        Me.maininc_chi_edu_kind_val_det_btn2.TabIndex = 10
-        Me.maininc_chi_edu_kind_val_det_btn2.Text = "詳細"
-        Me.maininc_chi_edu_kind_val_det_btn2.UseVisualStyleBackColor = True
-        '
-        'maininc_chi_edu_kind_val_label2
-        '
-        Me.maininc_chi_edu_kind_val_label2.AutoSize = True
-        Me.maininc_chi_edu_kind_val_label2.Location = New System.Drawing.Point(70, 3)
-        Me.maininc_chi_edu_kind_val_label2.Name = "maininc_chi_edu_kind_val_label2"
-        Me.maininc_chi_edu_kind_val_label2.Size = New System.Drawing.Size(100, 12)
-        Me.maininc_chi_edu_kind_val_label2.TabIndex = 11
-        Me.maininc_chi_edu_kind_val_label2.Text = "幼稚園"
-        '
-        'maininc_chi_edu_school_val_label2
-        '
-        Me.maininc_chi_edu_school_val_label2.AutoSize = True
-        Me.maininc_chi_edu_school_val_label2.Location = New System.Drawing.Point(5, 24)
-        Me.maininc_chi_edu_school_val_label2.Name = "maininc_chi_edu_school_val_label2"
-        Me.maininc_chi_edu_school_val_label2.Size = New System.Drawing.Size(60, 12)
-        Me.maininc_chi_edu_school_val_label2.TabIndex = 12
-        Me.maininc_chi_edu_school_val_label2.Text = "教育費"
-        '
-        'maininc_chi_edu_all_val_label2
-        '
-        Me.maininc_chi_edu_all_val_label2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_2BindingSource, "all_val", True))
-        Me.maininc_chi_edu_all_val_label2.Location = New System.Drawing.Point(3, 17)
-        Me.maininc_chi_edu_all_val_label2.Name = "maininc_chi_edu_all_val_label2"
-        Me.maininc_chi_edu_all_val_label2.Size = New System.Drawing.Size(80, 12)
-        Me.maininc_chi_edu_all_val_label2.TabIndex = 13
-        '
-        'maininc_chi_edu_ele_school_val2
-        '
-        Me.maininc_chi_edu_ele_school_val2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_2BindingSource, "ele_school_val", True))
-        Me.maininc_chi_edu_ele_school_val2.Location = New System.Drawing.Point(180, 19)
-        Me.maininc_chi_edu_ele_school_val2.Name = "maininc_chi_edu_ele_school_val2"
-        Me.maininc_chi_edu_ele_school_val2.Size = New System.Drawing.Size(58, 19)
-        Me.maininc_chi_edu_ele_school_val2.TabIndex = 14
-        '
-        'maininc_chi_edu_mid_school_val2
-        '
-        Me.maininc_chi_edu_mid_school_val2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_2BindingSource, "mid_school_val", True))
-        Me.maininc_chi_edu_mid_school_val2.Location = New System.Drawing.Point(290, 19)
-        Me.maininc_chi_edu_mid_school_val2.Name = "maininc_chi_edu_mid_school_val2"
-        Me.maininc_chi_edu_mid_school_val2.Size = New System.Drawing.Size(58, 19)
-        Me.maininc_chi_edu_mid_school_val2.TabIndex = 15
-        '
-        'maininc_chi_edu_high_school_val2
-        '
-        Me.maininc_chi_edu_high_school_val2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_2BindingSource, "high_school_val", True))
-        Me.maininc_chi_edu_high_school_val2.Location = New System.Drawing.Point(400, 19)
-        Me.maininc_chi_edu_high_school_val2.Name = "maininc_chi_edu_high_school_val2"
-        Me.maininc_chi_edu_high_school_val2.Size = New System.Drawing.Size(58, 19)
-        Me.maininc_chi_edu_high_school_val2.TabIndex = 16
-        '
-        'maininc_chi_edu_college_school_val2
-        '
-        Me.maininc_chi_edu_college_school_val2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_2BindingSource, "univ_school_val", True))
-        Me.maininc_chi_edu_college_school_val2.Location = New System.Drawing.Point(510, 19)
-        Me.maininc_chi_edu_college_school_val2.Name = "maininc_chi_edu_college_school_val2"
-        Me.maininc_chi_edu_college_school_val2.Size = New System.Drawing.Size(58, 19)
-        Me.maininc_chi_edu_college_school_val2.TabIndex = 17
-        '
-        'maininc_chi_edu_school_test_val_btn2
-        '
-        Me.maininc_chi_edu_school_test_val_btn2.Location = New System.Drawing.Point(620, 17)
-        Me.maininc_chi_edu_school_test_val_btn2.Name = "maininc_chi_edu_school_test_val_btn2"
-        Me.maininc_chi_edu_school_test_val_btn2.Size = New System.Drawing.Size(100, 23)
-        Me.maininc_chi_edu_school_test_val_btn2.TabIndex = 18
-        Me.maininc_chi_edu_school_test_val_btn2.Text = "教育費参考資料"
-        Me.maininc_chi_edu_school_test_val_btn2.UseVisualStyleBackColor = True
-        '
-        'maininc_chi_edu_school_type_panel2
-        '
-        Me.maininc_chi_edu_school_type_panel2.Controls.Add(Me.maininc_chi_edu_area_mno2)
-        Me.maininc_chi_edu_school_type_panel2.Controls.Add(Me.maininc_chi_edu_area_label2)
-        Me.maininc_chi_edu_school_type_panel2.Controls.Add(Me.maininc_chi_edu_study_mno2)
-        Me.maininc_chi_edu_school_type_panel2.Controls.Add(Me.maininc_chi_edu_colleges_label2)
-        Me.maininc_chi_edu_school_type_panel2.Controls.Add(Me.maininc_chi_edu_college_mno2)
-        Me.maininc_chi_edu_school_type_panel2.Controls.Add(Me.maininc_chi_edu_high_school_mno2)
-        Me.maininc_chi_edu_school_type_panel2.Controls.Add(Me.maininc_chi_edu_mid_school_mno2)
-        Me.maininc_chi_edu_school_type_panel2.Controls.Add(Me.maininc_chi_edu_ele_school_mno2)
-        Me.maininc_chi_edu_school_type_panel2.Controls.Add(Me.maininc_chi_edu_kind_school_mno2)
-        Me.maininc_chi_edu_school_type_panel2.Controls.Add(Me.maininc_chi_edu_school_type_label2)
-        Me.maininc_chi_edu_school_type_panel2.Controls.Add(Me.maininc_chi_edu_college_label2)
-        Me.maininc_chi_edu_school_type_panel2.Controls.Add(Me.maininc_chi_edu_high_school_label2)
-        Me.maininc_chi_edu_school_type_panel2.Controls.Add(Me.maininc_chi_edu_mid_school_label2)
-        Me.maininc_chi_edu_school_type_panel2.Controls.Add(Me.maininc_chi_edu_ele_school_label2)
-        Me.maininc_chi_edu_school_type_panel2.Controls.Add(Me.maininc_chi_edu_kind_school_label2)
-        Me.maininc_chi_edu_school_type_panel2.Location = New System.Drawing.Point(3, 26)
-        Me.maininc_chi_edu_school_type_panel2.Name = "maininc_chi_edu_school_type_panel2"
-        Me.maininc_chi_edu_school_type_panel2.Size = New System.Drawing.Size(941, 46)
-        Me.maininc_chi_edu_school_type_panel2.TabIndex = 10
-        '
-        'maininc_chi_edu_area_mno2
-        '
-        Me.maininc_chi_edu_area_mno2.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_2BindingSource, "area_mno", True))
-        Me.maininc_chi_edu_area_mno2.DataSource = Me.Areamst13BindingSource
-        Me.maininc_chi_edu_area_mno2.DisplayMember = "area_name"
-        Me.maininc_chi_edu_area_mno2.FormattingEnabled = True
-        Me.maininc_chi_edu_area_mno2.Location = New System.Drawing.Point(730, 19)
-        Me.maininc_chi_edu_area_mno2.Name = "maininc_chi_edu_area_mno2"
-        Me.maininc_chi_edu_area_mno2.Size = New System.Drawing.Size(100, 20)
-        Me.maininc_chi_edu_area_mno2.TabIndex = 0
-        Me.maininc_chi_edu_area_mno2.ValueMember = "area_name"
-        '
-        'maininc_chi_edu_area_label2
-        '
-        Me.maininc_chi_edu_area_label2.AutoSize = True
-        Me.maininc_chi_edu_area_label2.Location = New System.Drawing.Point(730, 3)
-        Me.maininc_chi_edu_area_label2.Name = "maininc_chi_edu_area_label2"
-        Me.maininc_chi_edu_area_label2.Size = New System.Drawing.Size(100, 12)
-        Me.maininc_chi_edu_area_label2.TabIndex = 1
-        Me.maininc_chi_edu_area_label2.Text = "住まい"
-        '
-        'maininc_chi_edu_study_mno2
-        '
-        Me.maininc_chi_edu_study_mno2.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_2BindingSource, "study_mno", True))
-        Me.maininc_chi_edu_study_mno2.DataSource = Me.Studymst13BindingSource
-        Me.maininc_chi_edu_study_mno2.DisplayMember = "study_name"
-        Me.maininc_chi_edu_study_mno2.FormattingEnabled = True
-        Me.maininc_chi_edu_study_mno2.Location = New System.Drawing.Point(620, 19)
-        Me.maininc_chi_edu_study_mno2.Name = "maininc_chi_edu_study_mno2"
-        Me.maininc_chi_edu_study_mno2.Size = New System.Drawing.Size(100, 20)
-        Me.maininc_chi_edu_study_mno2.TabIndex = 2
-        Me.maininc_chi_edu_study_mno2.ValueMember = "study_name"
-        '
-        'maininc_chi_edu_colleges_label2
-        '
-        Me.maininc_chi_edu_colleges_label2.AutoSize = True
-        Me.maininc_chi_edu_colleges_label2.Location = New System.Drawing.Point(620, 3)
-        Me.maininc_chi_edu_colleges_label2.Name = "maininc_chi_edu_colleges_label2"
-        Me.maininc_chi_edu_colleges_label2.Size = New System.Drawing.Size(100, 12)
-        Me.maininc_chi_edu_colleges_label2.TabIndex = 3
-        Me.maininc_chi_edu_colleges_label2.Text = "学部"
-        '
-        'maininc_chi_edu_college_mno2
-        '
-        Me.maininc_chi_edu_college_mno2.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_2BindingSource, "collenge_mno", True))
-        Me.maininc_chi_edu_college_mno2.DataSource = Me.Collengemst13BindingSource
-        Me.maininc_chi_edu_college_mno2.DisplayMember = "collenge_name"
-        Me.maininc_chi_edu_college_mno2.FormattingEnabled = True
-        Me.maininc_chi_edu_college_mno2.Location = New System.Drawing.Point(510, 19)
-        Me.maininc_chi_edu_college_mno2.Name = "maininc_chi_edu_college_mno2"
-        Me.maininc_chi_edu_college_mno2.Size = New System.Drawing.Size(100, 20)
-        Me.maininc_chi_edu_college_mno2.TabIndex = 4
-        Me.maininc_chi_edu_college_mno2.ValueMember = "collenge_name"
-        '
-        'maininc_chi_edu_high_school_mno2
-        '
-        Me.maininc_chi_edu_high_school_mno2.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_2BindingSource, "high_school_mno", True))
-        Me.maininc_chi_edu_high_school_mno2.DataSource = Me.Schoolmstmi1BindingSource
-        Me.maininc_chi_edu_high_school_mno2.DisplayMember = "school_name"
-        Me.maininc_chi_edu_high_school_mno2.FormattingEnabled = True
-        Me.maininc_chi_edu_high_school_mno2.Location = New System.Drawing.Point(400, 19)
-        Me.maininc_chi_edu_high_school_mno2.Name = "maininc_chi_edu_high_school_mno2"
-        Me.maininc_chi_edu_high_school_mno2.Size = New System.Drawing.Size(100, 20)
-        Me.maininc_chi_edu_high_school_mno2.TabIndex = 5
-        Me.maininc_chi_edu_high_school_mno2.ValueMember = "school_name"
-        '
-        'maininc_chi_edu_mid_school_mno2
-        '
-        Me.maininc_chi_edu_mid_school_mno2.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_2BindingSource, "mid_school_mno", True))
-        Me.maininc_chi_edu_mid_school_mno2.DataSource = Me.Schoolmstmi11BindingSource
-        Me.maininc_chi_edu_mid_school_mno2.DisplayMember = "school_name"
-        Me.maininc_chi_edu_mid_school_mno2.FormattingEnabled = True
-        Me.maininc_chi_edu_mid_school_mno2.Location = New System.Drawing.Point(290, 19)
-        Me.maininc_chi_edu_mid_school_mno2.Name = "maininc_chi_edu_mid_school_mno2"
-        Me.maininc_chi_edu_mid_school_mno2.Size = New System.Drawing.Size(100, 20)
-        Me.maininc_chi_edu_mid_school_mno2.TabIndex = 6
-        Me.maininc_chi_edu_mid_school_mno2.ValueMember = "school_name"
-        '
-        'maininc_chi_edu_ele_school_mno2
-        '
-        Me.maininc_chi_edu_ele_school_mno2.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_2BindingSource, "ele_school_mno", True))
-        Me.maininc_chi_edu_ele_school_mno2.DataSource = Me.Schoolmstmi12BindingSource
-        Me.maininc_chi_edu_ele_school_mno2.DisplayMember = "school_name"
-        Me.maininc_chi_edu_ele_school_mno2.FormattingEnabled = True
-        Me.maininc_chi_edu_ele_school_mno2.Location = New System.Drawing.Point(180, 19)
-        Me.maininc_chi_edu_ele_school_mno2.Name = "maininc_chi_edu_ele_school_mno2"
-        Me.maininc_chi_edu_ele_school_mno2.Size = New System.Drawing.Size(100, 20)
-        Me.maininc_chi_edu_ele_school_mno2.TabIndex = 7
-        Me.maininc_chi_edu_ele_school_mno2.ValueMember = "school_name"
-        '
-        'maininc_chi_edu_kind_school_mno2
-        '
-        Me.maininc_chi_edu_kind_school_mno2.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_2BindingSource, "kind_school_mno", True))
-        Me.maininc_chi_edu_kind_school_mno2.DataSource = Me.Schoolmstmi13BindingSource
-        Me.maininc_chi_edu_kind_school_mno2.DisplayMember = "school_name"
-        Me.maininc_chi_edu_kind_school_mno2.FormattingEnabled = True
-        Me.maininc_chi_edu_kind_school_mno2.Location = New System.Drawing.Point(70, 19)
-        Me.maininc_chi_edu_kind_school_mno2.Name = "maininc_chi_edu_kind_school_mno2"
-        Me.maininc_chi_edu_kind_school_mno2.Size = New System.Drawing.Size(100, 20)
-        Me.maininc_chi_edu_kind_school_mno2.TabIndex = 8
-        Me.maininc_chi_edu_kind_school_mno2.ValueMember = "school_name"
-        '
-        'maininc_chi_edu_school_type_label2
-        '
-        Me.maininc_chi_edu_school_type_label2.AutoSize = True
-        Me.maininc_chi_edu_school_type_label2.Location = New System.Drawing.Point(5, 24)
-        Me.maininc_chi_edu_school_type_label2.Name = "maininc_chi_edu_school_type_label2"
-        Me.maininc_chi_edu_school_type_label2.Size = New System.Drawing.Size(60, 12)
-        Me.maininc_chi_edu_school_type_label2.TabIndex = 9
-        Me.maininc_chi_edu_school_type_label2.Text = "学校種別"
-        '
-        'maininc_chi_edu_college_label2
-        '
-        Me.maininc_chi_edu_college_label2.AutoSize = True
-        Me.maininc_chi_edu_college_label2.Location = New System.Drawing.Point(510, 3)
-        Me.maininc_chi_edu_college_label2.Name = "maininc_chi_edu_college_label2"
-        Me.maininc_chi_edu_college_label2.Size = New System.Drawing.Size(100, 12)
-        Me.maininc_chi_edu_college_label2.TabIndex = 10
-        Me.maininc_chi_edu_college_label2.Text = "大学"
-        '
-        'maininc_chi_edu_high_school_label2
-        '
-        Me.maininc_chi_edu_high_school_label2.AutoSize = True
-        Me.maininc_chi_edu_high_school_label2.Location = New System.Drawing.Point(400, 3)
-        Me.maininc_chi_edu_high_school_label2.Name = "maininc_chi_edu_high_school_label2"
-        Me.maininc_chi_edu_high_school_label2.Size = New System.Drawing.Size(100, 12)
-        Me.maininc_chi_edu_high_school_label2.TabIndex = 11
-        Me.maininc_chi_edu_high_school_label2.Text = "高校"
-        '
-        'maininc_chi_edu_mid_school_label2
-        '
-        Me.maininc_chi_edu_mid_school_label2.AutoSize = True
-        Me.maininc_chi_edu_mid_school_label2.Location = New System.Drawing.Point(290, 3)
-        Me.maininc_chi_edu_mid_school_label2.Name = "maininc_chi_edu_mid_school_label2"
-        Me.maininc_chi_edu_mid_school_label2.Size = New System.Drawing.Size(100, 12)
-        Me.maininc_chi_edu_mid_school_label2.TabIndex = 12
-        Me.maininc_chi_edu_mid_school_label2.Text = "中学校"
-        '
-        'maininc_chi_edu_ele_school_label2
-        '
-        Me.maininc_chi_edu_ele_school_label2.AutoSize = True
-        Me.maininc_chi_edu_ele_school_label2.Location = New System.Drawing.Point(180, 3)
-        Me.maininc_chi_edu_ele_school_label2.Name = "maininc_chi_edu_ele_school_label2"
-        Me.maininc_chi_edu_ele_school_label2.Size = New System.Drawing.Size(100, 12)
-        Me.maininc_chi_edu_ele_school_label2.TabIndex = 13
-        Me.maininc_chi_edu_ele_school_label2.Text = "小学校"
-        '
-        'maininc_chi_edu_kind_school_label2
-        '
-        Me.maininc_chi_edu_kind_school_label2.AutoSize = True
-        Me.maininc_chi_edu_kind_school_label2.Location = New System.Drawing.Point(70, 3)
-        Me.maininc_chi_edu_kind_school_label2.Name = "maininc_chi_edu_kind_school_label2"
-        Me.maininc_chi_edu_kind_school_label2.Size = New System.Drawing.Size(100, 12)
-        Me.maininc_chi_edu_kind_school_label2.TabIndex = 14
-        Me.maininc_chi_edu_kind_school_label2.Text = "幼稚園"
-        '
-        'maininc_chi_edu_all_val_panel2
-        '
-        Me.maininc_chi_edu_all_val_panel2.Controls.Add(Me.maininc_chi_edu_all_vals_label2)
-        Me.maininc_chi_edu_all_val_panel2.Controls.Add(Me.maininc_chi_edu_all_upval_label2)
-        Me.maininc_chi_edu_all_val_panel2.Location = New System.Drawing.Point(851, 74)
-        Me.maininc_chi_edu_all_val_panel2.Name = "maininc_chi_edu_all_val_panel2"
-        Me.maininc_chi_edu_all_val_panel2.Size = New System.Drawing.Size(91, 46)
-        Me.maininc_chi_edu_all_val_panel2.TabIndex = 11
-        '
-        'maininc_chi_edu_all_vals_label2
-        '
-        Me.maininc_chi_edu_all_vals_label2.AutoSize = True
-        Me.maininc_chi_edu_all_vals_label2.Location = New System.Drawing.Point(3, 3)
-        Me.maininc_chi_edu_all_vals_label2.Name = "maininc_chi_edu_all_vals_label2"
-        Me.maininc_chi_edu_all_vals_label2.Size = New System.Drawing.Size(60, 12)
-        Me.maininc_chi_edu_all_vals_label2.TabIndex = 0
-        Me.maininc_chi_edu_all_vals_label2.Text = "合計金額"
-        '
-        'maininc_chi_edu_all_upval_label2
-        '
-        Me.maininc_chi_edu_all_upval_label2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_2BindingSource, "upall_val", True))
-        Me.maininc_chi_edu_all_upval_label2.Location = New System.Drawing.Point(3, 30)
-        Me.maininc_chi_edu_all_upval_label2.Name = "maininc_chi_edu_all_upval_label2"
-        Me.maininc_chi_edu_all_upval_label2.Size = New System.Drawing.Size(80, 12)
-        Me.maininc_chi_edu_all_upval_label2.TabIndex = 1
-        '
-        'maininc_chi_edu1
-        '
-        Me.maininc_chi_edu1.Controls.Add(Me.maininc_chi_edu_grade_label1)
-        Me.maininc_chi_edu1.Controls.Add(Me.maininc_chi_edu_year_label1)
-        Me.maininc_chi_edu1.Controls.Add(Me.maininc_chi_edu_year_text1)
-        Me.maininc_chi_edu1.Controls.Add(Me.maininc_chi_edu_status_label1)
-        Me.maininc_chi_edu1.Controls.Add(Me.maininc_chi_edu_status_combo1)
-        Me.maininc_chi_edu1.Controls.Add(Me.maininc_chi_edu_fs_age_label1)
-        Me.maininc_chi_edu1.Controls.Add(Me.maininc_chi_edu_age_label1)
-        Me.maininc_chi_edu1.Controls.Add(Me.maininc_chi_edu_fsno_label1)
-        Me.maininc_chi_edu1.Controls.Add(Me.maininc_chi_edu_fsno_text1)
-        Me.maininc_chi_edu1.Controls.Add(Me.maininc_chi_edu_school_type_panel1)
-        Me.maininc_chi_edu1.Controls.Add(Me.maininc_chi_edu_school_val_panel1)
-        Me.maininc_chi_edu1.Controls.Add(Me.maininc_chi_edu_all_val_panel1)
-        Me.maininc_chi_edu1.Location = New System.Drawing.Point(6, 934)
-        Me.maininc_chi_edu1.Name = "maininc_chi_edu1"
-        Me.maininc_chi_edu1.Size = New System.Drawing.Size(951, 124)
-        Me.maininc_chi_edu1.TabIndex = 9
-        '
-        'maininc_chi_edu_grade_label1
-        '
-        Me.maininc_chi_edu_grade_label1.AutoSize = True
-        Me.maininc_chi_edu_grade_label1.Location = New System.Drawing.Point(413, 8)
-        Me.maininc_chi_edu_grade_label1.Name = "maininc_chi_edu_grade_label1"
-        Me.maininc_chi_edu_grade_label1.Size = New System.Drawing.Size(30, 12)
-        Me.maininc_chi_edu_grade_label1.TabIndex = 0
-        Me.maininc_chi_edu_grade_label1.Text = "年生"
-        '
-        'maininc_chi_edu_year_label1
-        '
-        Me.maininc_chi_edu_year_label1.AutoSize = True
-        Me.maininc_chi_edu_year_label1.Location = New System.Drawing.Point(351, 8)
-        Me.maininc_chi_edu_year_label1.Name = "maininc_chi_edu_year_label1"
-        Me.maininc_chi_edu_year_label1.Size = New System.Drawing.Size(30, 12)
-        Me.maininc_chi_edu_year_label1.TabIndex = 1
-        Me.maininc_chi_edu_year_label1.Text = "学年"
-        '
-        'maininc_chi_edu_year_text1
-        '
-        Me.maininc_chi_edu_year_text1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_1BindingSource, "sch_status_grade", True))
-        Me.maininc_chi_edu_year_text1.Location = New System.Drawing.Point(387, 8)
-        Me.maininc_chi_edu_year_text1.Name = "maininc_chi_edu_year_text1"
-        Me.maininc_chi_edu_year_text1.Size = New System.Drawing.Size(20, 12)
-        Me.maininc_chi_edu_year_text1.TabIndex = 2
-        '
-        'maininc_chi_edu_status_label1
-        '
-        Me.maininc_chi_edu_status_label1.AutoSize = True
-        Me.maininc_chi_edu_status_label1.Location = New System.Drawing.Point(229, 8)
-        Me.maininc_chi_edu_status_label1.Name = "maininc_chi_edu_status_label1"
-        Me.maininc_chi_edu_status_label1.Size = New System.Drawing.Size(50, 12)
-        Me.maininc_chi_edu_status_label1.TabIndex = 3
-        Me.maininc_chi_edu_status_label1.Text = "就学状況"
-        '
-        'maininc_chi_edu_status_combo1
-        '
-        Me.maininc_chi_edu_status_combo1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_1BindingSource, "sch_status_mno", True))
-        Me.maininc_chi_edu_status_combo1.Location = New System.Drawing.Point(285, 8)
-        Me.maininc_chi_edu_status_combo1.Name = "maininc_chi_edu_status_combo1"
-        Me.maininc_chi_edu_status_combo1.Size = New System.Drawing.Size(60, 12)
-        Me.maininc_chi_edu_status_combo1.TabIndex = 4
-        '
-        'maininc_chi_edu_fs_age_label1
-        '
-        Me.maininc_chi_edu_fs_age_label1.AutoSize = True
-        Me.maininc_chi_edu_fs_age_label1.Location = New System.Drawing.Point(183, 8)
-        Me.maininc_chi_edu_fs_age_label1.Name = "maininc_chi_edu_fs_age_label1"
-        Me.maininc_chi_edu_fs_age_label1.Size = New System.Drawing.Size(40, 12)
-        Me.maininc_chi_edu_fs_age_label1.TabIndex = 5
-        '
-        'maininc_chi_edu_age_label1
-        '
-        Me.maininc_chi_edu_age_label1.AutoSize = True
-        Me.maininc_chi_edu_age_label1.Location = New System.Drawing.Point(147, 8)
-        Me.maininc_chi_edu_age_label1.Name = "maininc_chi_edu_age_label1"
-        Me.maininc_chi_edu_age_label1.Size = New System.Drawing.Size(30, 12)
-        Me.maininc_chi_edu_age_label1.TabIndex = 6
-        Me.maininc_chi_edu_age_label1.Text = "年齢"
-        '
-        'maininc_chi_edu_fsno_label1
-        '
-        Me.maininc_chi_edu_fsno_label1.AutoSize = True
-        Me.maininc_chi_edu_fsno_label1.Location = New System.Drawing.Point(5, 8)
-        Me.maininc_chi_edu_fsno_label1.Name = "maininc_chi_edu_fsno_label1"
-        Me.maininc_chi_edu_fsno_label1.Size = New System.Drawing.Size(40, 12)
-        Me.maininc_chi_edu_fsno_label1.TabIndex = 7
-        Me.maininc_chi_edu_fsno_label1.Text = "お子様"
-        '
-        'maininc_chi_edu_fsno_text1
-        '
-        Me.maininc_chi_edu_fsno_text1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_1BindingSource, "child_edu_fs_no", True))
-        Me.maininc_chi_edu_fsno_text1.Location = New System.Drawing.Point(51, 8)
-        Me.maininc_chi_edu_fsno_text1.Name = "maininc_chi_edu_fsno_text1"
-        Me.maininc_chi_edu_fsno_text1.Size = New System.Drawing.Size(90, 12)
-        Me.maininc_chi_edu_fsno_text1.TabIndex = 8
-        '
-        'maininc_chi_edu_school_type_panel1
-        '
-        Me.maininc_chi_edu_school_type_panel1.Controls.Add(Me.maininc_chi_edu_area_mno1)
-        Me.maininc_chi_edu_school_type_panel1.Controls.Add(Me.maininc_chi_edu_area_label1)
-        Me.maininc_chi_edu_school_type_panel1.Controls.Add(Me.maininc_chi_edu_study_mno1)
-        Me.maininc_chi_edu_school_type_panel1.Controls.Add(Me.maininc_chi_edu_colleges_label1)
-        Me.maininc_chi_edu_school_type_panel1.Controls.Add(Me.maininc_chi_edu_college_mno1)
-        Me.maininc_chi_edu_school_type_panel1.Controls.Add(Me.maininc_chi_edu_high_school_mno1)
-        Me.maininc_chi_edu_school_type_panel1.Controls.Add(Me.maininc_chi_edu_mid_school_mno1)
-        Me.maininc_chi_edu_school_type_panel1.Controls.Add(Me.maininc_chi_edu_ele_school_mno1)
-        Me.maininc_chi_edu_school_type_panel1.Controls.Add(Me.maininc_chi_edu_kind_school_mno1)
-        Me.maininc_chi_edu_school_type_panel1.Controls.Add(Me.maininc_chi_edu_school_type_label1)
-        Me.maininc_chi_edu_school_type_panel1.Controls.Add(Me.maininc_chi_edu_college_label1)
-        Me.maininc_chi_edu_school_type_panel1.Controls.Add(Me.maininc_chi_edu_high_school_label1)
-        Me.maininc_chi_edu_school_type_panel1.Controls.Add(Me.maininc_chi_edu_mid_school_label1)
-        Me.maininc_chi_edu_school_type_panel1.Controls.Add(Me.maininc_chi_edu_ele_school_label1)
-        Me.maininc_chi_edu_school_type_panel1.Controls.Add(Me.maininc_chi_edu_kind_school_label1)
-        Me.maininc_chi_edu_school_type_panel1.Location = New System.Drawing.Point(3, 26)
-        Me.maininc_chi_edu_school_type_panel1.Name = "maininc_chi_edu_school_type_panel1"
-        Me.maininc_chi_edu_school_type_panel1.Size = New System.Drawing.Size(941, 46)
-        Me.maininc_chi_edu_school_type_panel1.TabIndex = 9
-        '
-        'maininc_chi_edu_area_mno1
-        '
-        Me.maininc_chi_edu_area_mno1.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_1BindingSource, "area_mno", True))
-        Me.maininc_chi_edu_area_mno1.DataSource = Me.Areamst3BindingSource1
-        Me.maininc_chi_edu_area_mno1.DisplayMember = "area_name"
-        Me.maininc_chi_edu_area_mno1.FormattingEnabled = True
-        Me.maininc_chi_edu_area_mno1.Location = New System.Drawing.Point(730, 19)
-        Me.maininc_chi_edu_area_mno1.Name = "maininc_chi_edu_area_mno1"
-        Me.maininc_chi_edu_area_mno1.Size = New System.Drawing.Size(100, 20)
-        Me.maininc_chi_edu_area_mno1.TabIndex = 0
-        Me.maininc_chi_edu_area_mno1.ValueMember = "area_name"
-        '
-        'maininc_chi_edu_area_label1
-        '
-        Me.maininc_chi_edu_area_label1.AutoSize = True
-        Me.maininc_chi_edu_area_label1.Location = New System.Drawing.Point(730, 3)
-        Me.maininc_chi_edu_area_label1.Name = "maininc_chi_edu_area_label1"
-        Me.maininc_chi_edu_area_label1.Size = New System.Drawing.Size(100, 12)
-        Me.maininc_chi_edu_area_label1.TabIndex = 1
-        Me.maininc_chi_edu_area_label1.Text = "住まい"
-        '
-        'maininc_chi_edu_study_mno1
-        '
-        Me.maininc_chi_edu_study_mno1.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_1BindingSource, "study_mno", True))
-        Me.maininc_chi_edu_study_mno1.DataSource = Me.Studymst3BindingSource1
-        Me.maininc_chi_edu_study_mno1.DisplayMember = "study_name"
-        Me.maininc_chi_edu_study_mno1.FormattingEnabled = True
-        Me.maininc_chi_edu_study_mno1.Location = New System.Drawing.Point(620, 19)
-        Me.maininc_chi_edu_study_mno1.Name = "maininc_chi_edu_study_mno1"
-        Me.maininc_chi_edu_study_mno1.Size = New System.Drawing.Size(100, 20)
-        Me.maininc_chi_edu_study_mno1.TabIndex = 2
-        Me.maininc_chi_edu_study_mno1.ValueMember = "study_name"
-        '
-        'maininc_chi_edu_colleges_label1
-        '
-        Me.maininc_chi_edu_colleges_label1.AutoSize = True
-        Me.maininc_chi_edu_colleges_label1.Location = New System.Drawing.Point(620, 3)
-        Me.maininc_chi_edu_colleges_label1.Name = "maininc_chi_edu_colleges_label1"
-        Me.maininc_chi_edu_colleges_label1.Size = New System.Drawing.Size(100, 12)
-        Me.maininc_chi_edu_colleges_label1.TabIndex = 3
-        Me.maininc_chi_edu_colleges_label1.Text = "学部"
-        '
-        'maininc_chi_edu_college_mno1
-        '
-        Me.maininc_chi_edu_college_mno1.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_1BindingSource, "collenge_mno", True))
-        Me.maininc_chi_edu_college_mno1.DataSource = Me.Collengemst3BindingSource1
-        Me.maininc_chi_edu_college_mno1.DisplayMember = "collenge_name"
-        Me.maininc_chi_edu_college_mno1.FormattingEnabled = True
-        Me.maininc_chi_edu_college_mno1.Location = New System.Drawing.Point(510, 19)
-        Me.maininc_chi_edu_college_mno1.Name = "maininc_chi_edu_college_mno1"
-        Me.maininc_chi_edu_college_mno1.Size = New System.Drawing.Size(100, 20)
-        Me.maininc_chi_edu_college_mno1.TabIndex = 4
-        Me.maininc_chi_edu_college_mno1.ValueMember = "collenge_name"
-        '
-        'maininc_chi_edu_high_school_mno1
-        '
-        Me.maininc_chi_edu_high_school_mno1.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_1BindingSource, "high_school_mno", True))
-        Me.maininc_chi_edu_high_school_mno1.DataSource = Me.SchoolmstmiBindingSource
-        Me.maininc_chi_edu_high_school_mno1.DisplayMember = "school_name"
-        Me.maininc_chi_edu_high_school_mno1.FormattingEnabled = True
-        Me.maininc_chi_edu_high_school_mno1.Location = New System.Drawing.Point(400, 19)
-        Me.maininc_chi_edu_high_school_mno1.Name = "maininc_chi_edu_high_school_mno1"
-        Me.maininc_chi_edu_high_school_mno1.Size = New System.Drawing.Size(100, 20)
-        Me.maininc_chi_edu_high_school_mno1.TabIndex = 5
-        Me.maininc_chi_edu_high_school_mno1.ValueMember = "school_name"
-        '
-        'maininc_chi_edu_mid_school_mno1
-        '
-        Me.maininc_chi_edu_mid_school_mno1.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_1BindingSource, "mid_school_mno", True))
-        Me.maininc_chi_edu_mid_school_mno1.DataSource = Me.Schoolmstmi1BindingSource1
-        Me.maininc_chi_edu_mid_school_mno1.DisplayMember = "school_name"
-        Me.maininc_chi_edu_mid_school_mno1.FormattingEnabled = True
-        Me.maininc_chi_edu_mid_school_mno1.Location = New System.Drawing.Point(290, 19)
-        Me.maininc_chi_edu_mid_school_mno1.Name = "maininc_chi_edu_mid_school_mno1"
-        Me.maininc_chi_edu_mid_school_mno1.Size = New System.Drawing.Size(100, 20)
-        Me.maininc_chi_edu_mid_school_mno1.TabIndex = 6
-        Me.maininc_chi_edu_mid_school_mno1.ValueMember = "school_name"
-        '
-        'maininc_chi_edu_ele_school_mno1
-        '
-        Me.maininc_chi_edu_ele_school_mno1.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_1BindingSource, "ele_school_mno", True))
-        Me.maininc_chi_edu_ele_school_mno1.DataSource = Me.Schoolmstmi2BindingSource1
-        Me.maininc_chi_edu_ele_school_mno1.DisplayMember = "school_name"
-        Me.maininc_chi_edu_ele_school_mno1.FormattingEnabled = True
-        Me.maininc_chi_edu_ele_school_mno1.Location = New System.Drawing.Point(180, 19)
-        Me.maininc_chi_edu_ele_school_mno1.Name = "maininc_chi_edu_ele_school_mno1"
-        Me.maininc_chi_edu_ele_school_mno1.Size = New System.Drawing.Size(100, 20)
-        Me.maininc_chi_edu_ele_school_mno1.TabIndex = 7
-        Me.maininc_chi_edu_ele_school_mno1.ValueMember = "school_name"
-        '
-        'maininc_chi_edu_kind_school_mno1
-        '
-        Me.maininc_chi_edu_kind_school_mno1.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl3_1BindingSource, "kind_school_mno", True))
-        Me.maininc_chi_edu_kind_school_mno1.DataSource = Me.Schoolmstmi3BindingSource1
-        Me.maininc_chi_edu_kind_school_mno1.DisplayMember = "school_name"
-        Me.maininc_chi_edu_kind_school_mno1.FormattingEnabled = True
-        Me.maininc_chi_edu_kind_school_mno1.Location = New System.Drawing.Point(70, 19)
-        Me.maininc_chi_edu_kind_school_mno1.Name = "maininc_chi_edu_kind_school_mno1"
-        Me.maininc_chi_edu_kind_school_mno1.Size = New System.Drawing.Size(100, 20)
-        Me.maininc_chi_edu_kind_school_mno1.TabIndex = 8
-        Me.maininc_chi_edu_kind_school_mno1.ValueMember = "school_name"
-        '
-        'maininc_chi_edu_school_type_label1
-        '
-        Me.maininc_chi_edu_school_type_label1.AutoSize = True
-        Me.maininc_chi_edu_school_type_label1.Location = New System.Drawing.Point(5, 24)
-        Me.maininc_chi_edu_school_type_label1.Name = "maininc_chi_edu_school_type_label1"
-        Me.maininc_chi_edu_school_type_label1.Size = New System.Drawing.Size(60, 12)
-        Me.maininc_chi_edu_school_type_label1.TabIndex = 9
-        Me.maininc_chi_edu_school_type_label1.Text = "学校種別"
-        '
-        'maininc_chi_edu_college_label1
-        '
-        Me.maininc_chi_edu_college_label1.AutoSize = True
-        Me.maininc_chi_edu_college_label1.Location = New System.Drawing.Point(510, 3)
-        Me.maininc_chi_edu_college_label1.Name = "maininc_chi_edu_college_label1"
-        Me.maininc_chi_edu_college_label1.Size = New System.Drawing.Size(100, 12)
-        Me.maininc_chi_edu_college_label1.TabIndex = 10
-        Me.maininc_chi_edu_college_label1.Text = "大学"
-        '
-        'maininc_chi_edu_high_school_label1
-        '
-        Me.maininc_chi_edu_high_school_label1.AutoSize = True
-        Me.maininc_chi_edu_high_school_label1.Location = New System.Drawing.Point(400, 3)
-        Me.maininc_chi_edu_high_school_label1.Name = "maininc_chi_edu_high_school_label1"
-        Me.maininc_chi_edu_high_school_label1.Size = New System.Drawing.Size(100, 12)
-        Me.maininc_chi_edu_high_school_label1.TabIndex = 11
-        Me.maininc_chi_edu_high_school_label1.Text = "高校"
-        '
-        'maininc_chi_edu_mid_school_label1
-        '
-        Me.maininc_chi_edu_mid_school_label1.AutoSize = True
-        Me.maininc_chi_edu_mid_school_label1.Location = New System.Drawing.Point(290, 3)
-        Me.maininc_chi_edu_mid_school_label1.Name = "maininc_chi_edu_mid_school_label1"
-        Me.maininc_chi_edu_mid_school_label1.Size = New System.Drawing.Size(100, 12)
-        Me.maininc_chi_edu_mid_school_label1.TabIndex = 12
-        Me.maininc_chi_edu_mid_school_label1.Text = "中学校"
-        '
-        'maininc_chi_edu_ele_school_label1
-        '
-        Me.maininc_chi_edu_ele_school_label1.AutoSize = True
-        Me.maininc_chi_edu_ele_school_label1.Location = New System.Drawing.Point(180, 3)
-        Me.maininc_chi_edu_ele_school_label1.Name = "maininc_chi_edu_ele_school_label1"
-        Me.maininc_chi_edu_ele_school_label1.Size = New System.Drawing.Size(100, 12)
-        Me.maininc_chi_edu_ele_school_label1.TabIndex = 13
-        Me.maininc_chi_edu_ele_school_label1.Text = "小学校"
-        '
-        'maininc_chi_edu_kind_school_label1
-        '
-        Me.maininc_chi_edu_kind_school_label1.AutoSize = True
-        Me.maininc_chi_edu_kind_school_label1.Location = New System.Drawing.Point(70, 3)
-        Me.maininc_chi_edu_kind_school_label1.Name = "maininc_chi_edu_kind_school_label1"
-        Me.maininc_chi_edu_kind_school_label1.Size = New System.Drawing.Size(100, 12)
-        Me.maininc_chi_edu_kind_school_label1.TabIndex = 14
-        Me.maininc_chi_edu_kind_school_label1.Text = "幼稚園"
-        '
-        'maininc_chi_edu_school_val_panel1
-        '
-        Me.maininc_chi_edu_school_val_panel1.Controls.Add(Me.maininc_chi_edu_high_val_det_btn1)
-        Me.maininc_chi_edu_school_val_panel1.Controls.Add(Me.maininc_chi_edu_high_val_label1)
-        Me.maininc_chi_edu_school_val_panel1.Controls.Add(Me.maininc_chi_edu_mid_val_det_btn1)
-        Me.maininc_chi_edu_school_val_panel1.Controls.Add(Me.maininc_chi_edu_mid_val_label1)
-        Me.maininc_chi_edu_school_val_panel1.Controls.Add(Me.maininc_chi_edu_ele_val_det_btn1)
-        Me.maininc_chi_edu_school_val_panel1.Controls.Add(Me.maininc_chi_edu_ele_val_label1)
-        Me.maininc_chi_edu_school_val_panel1.Controls.Add(Me.maininc_chi_edu_kind_val_det_btn1)
-        Me.maininc_chi_edu_school_val_panel1.Controls.Add(Me.maininc_chi_edu_kind_val_label1)
-        Me.maininc_chi_edu_school_val_panel1.Controls.Add(Me.maininc_chi_edu_school_val_label1)
-        Me.maininc_chi_edu_school_val_panel1.Controls.Add(Me.maininc_chi_edu_kind_school_val1)
-        Me.maininc_chi_edu_school_val_panel1.Controls.Add(Me.maininc_chi_edu_colleges_val_label1)
-        Me.maininc_chi_edu_school_val_panel1.Controls.Add(Me.maininc_chi_edu_college_val_det_btn1)
-        Me.maininc_chi_edu_school_val_panel1.Controls.Add(Me.maininc_chi_edu_college_val_label1)
-        Me.maininc_chi_edu_school_val_panel1.Controls.Add(Me.maininc_chi_edu_all_val_label1)
-        Me.maininc_chi_edu_school_val_panel1.Controls.Add(Me.maininc_chi_edu_ele_school_val1)
-        Me.maininc_chi_edu_school_val_panel1.Controls.Add(Me.maininc_chi_edu_high_school_val1)
-        Me.maininc_chi_edu_school_val_panel1.Controls.Add(Me.maininc_chi_edu_mid_school_val1)
-        Me.maininc_chi_edu_school_val_panel1.Controls.Add(Me.maininc_chi_edu_college_school_val1)
-        Me.maininc_chi_edu_school_val_panel1.Controls.Add(Me.maininc_chi_edu_school_test_val_btn1)
-        Me.maininc_chi_edu_school_val_panel1.Location = New System.Drawing.Point(3, 74)
-        Me.maininc_chi_edu_school_val_panel1.Name = "maininc_chi_edu_school_val_panel1"
-        Me.maininc_chi_edu_school_val_panel1.Size = New System.Drawing.Size(845, 46)
-        Me.maininc_chi_edu_school_val_panel1.TabIndex = 10
-        '
-        'maininc_chi_edu_high_val_det_btn1
-        '
-        Me.maininc_chi_edu_high_val_det_btn1.Location = New System.Drawing.Point(460, 18)
-        Me.maininc_chi_edu_high_val_det_btn1.Name = "maininc_chi_edu_high_val_det_btn1"
-        Me.maininc_chi_edu_high_val_det_btn1.Size = New System.Drawing.Size(40, 21)
-        Me.maininc_chi_edu_high_val_det_btn1.TabIndex = 0
-        Me.maininc_chi_edu_high_val_det_btn1.Text = "詳細"
-        Me.maininc_chi_edu_high_val_det_btn1.UseVisualStyleBackColor = True
-        '
-        'maininc_chi_edu_high_val_label1
-        '
-        Me.maininc_chi_edu_high_val_label1.AutoSize = True
-        Me.maininc_chi_edu_high_val_label1.Location = New System.Drawing.Point(400, 3)
-        Me.maininc_chi_edu_high_val_label1.Name = "maininc_chi_edu_high_val_label1"
-        Me.maininc_chi_edu_high_val_label1.Size = New System.Drawing.Size(100, 12)
-        Me.maininc_chi_edu_high_val_label1.TabIndex = 1
-        Me.maininc_chi_edu_high_val_label1.Text = "高校"
-        '
-        'maininc_chi_edu_mid_val_det_btn1
-        '
-        Me.maininc_chi_edu_mid_val_det_btn1.Location = New System.Drawing.Point(350, 18)
-        Me.maininc_chi_edu_mid_val_det_btn1.Name = "maininc_chi_edu_mid_val_det_btn1"
-        Me.maininc_chi_edu_mid_val_det_btn1.Size = New System.Drawing.Size(40, 21)
-        Me.maininc_chi_edu_mid_val_det_btn1.TabIndex = 2
-        Me.maininc_chi_edu_mid_val_det_btn1.Text = "詳細"
-        Me.maininc_chi_edu_mid_val_det_btn1.UseVisualStyleBackColor = True
-        '
-        'maininc_chi_edu_mid_val_label1
-        '
-        Me.maininc_chi_edu_mid_val_label1.AutoSize = True
-        Me.maininc_chi_edu_mid_val_label1.Location = New System.Drawing.Point(290, 3)
-        Me.maininc_chi_edu_mid_val_label1.Name = "maininc_chi_edu_mid_val_label1"
-        Me.maininc_chi_edu_mid_val_label1.Size = New System.Drawing.Size(100, 12)
-        Me.maininc_chi_edu_mid_val_label1.TabIndex = 3
-        Me.maininc_chi_edu_mid_val_label1.Text = "中学校"
-        '
-        'maininc_chi_edu_ele_val_det_btn1
-        '
-        Me.maininc_chi_edu_ele_val_det_btn1.Location = New System.Drawing.Point(240, 18)
-        Me.maininc_chi_edu_ele_val_det_btn1.Name = "maininc_chi_edu_ele_val_det_btn1"
-        Me.maininc_chi_edu_ele_val_det_btn1.Size = New System.Drawing.Size(40, 21)
-        Me.maininc_chi_edu_ele_val_det_btn1.TabIndex = 4
-        Me.maininc_chi_edu_ele_val_det_btn1.Text = "詳細"
-        Me.maininc_chi_edu_ele_val_det_btn1.UseVisualStyleBackColor = True
-        '
-        'maininc_chi_edu_ele_val_label1
-        '
-        Me.maininc_chi_edu_ele_val_label1.AutoSize = True
-        Me.maininc_chi_edu_ele_val_label1.Location = New System.Drawing.Point(180, 3)
-        Me.maininc_chi_edu_ele_val_label1.Name = "maininc_chi_edu_ele_val_label1"
-        Me.maininc_chi_edu_ele_val_label1.Size = New System.Drawing.Size(100, 12)
-        Me.maininc_chi_edu_ele_val_label1.TabIndex = 5
-        Me.maininc_chi_edu_ele_val_label1.Text = "小学校"
-        '
-        'maininc_chi_edu_kind_val_det_btn1
-        '
-        Me.maininc_chi_edu_kind_val_det_btn1.Location = New System.Drawing.Point(130, 18)
-        Me.maininc_chi_edu_kind_val_det_btn1.Name = "maininc_chi_edu_kind_val_det_btn1"
-        Me.maininc_chi_edu_kind_val_det_btn1.Size = New System.Drawing.Size(40, 21)
-        Me.maininc_chi_edu_kind_val_det_btn1.TabIndex = 6
-        Me.maininc_chi_edu_kind_val_det_btn1.Text = "詳細"
-        Me.maininc_chi_edu_kind_val_det_btn1.UseVisualStyleBackColor = True
-        '
-        'maininc_chi_edu_kind_val_label1
-        '
-        Me.maininc_chi_edu_kind_val_label1.AutoSize = True
-        Me.maininc_chi_edu_kind_val_label1.Location = New System.Drawing.Point(70, 3)
-        Me.maininc_chi_edu_kind_val_label1.Name = "maininc_chi_edu_kind_val_label1"
-        Me.maininc_chi_edu_kind_val_label1.Size = New System.Drawing.Size(100, 12)
-        Me.maininc_chi_edu_kind_val_label1.TabIndex = 7
-        Me.maininc_chi_edu_kind_val_label1.Text = "幼稚園"
-        '
-        'maininc_chi_edu_school_val_label1
-        '
-        Me.maininc_chi_edu_school_val_label1.AutoSize = True
-        Me.maininc_chi_edu_school_val_label1.Location = New System.Drawing.Point(5, 24)
-        Me.maininc_chi_edu_school_val_label1.Name = "maininc_chi_edu_school_val_label1"
-        Me.maininc_chi_edu_school_val_label1.Size = New System.Drawing.Size(60, 12)
-        Me.maininc_chi_edu_school_val_label1.TabIndex = 8
-        Me.maininc_chi_edu_school_val_label1.Text = "教育費"
-        '
-        'maininc_chi_edu_kind_school_val1
-        '
-        Me.maininc_chi_edu_kind_school_val1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_1BindingSource, "kind_school_val", True))
-        Me.maininc_chi_edu_kind_school_val1.Location = New System.Drawing.Point(70, 19)
-        Me.maininc_chi_edu_kind_school_val1.Name = "maininc_chi_edu_kind_school_val1"
-        Me.maininc_chi_edu_kind_school_val1.Size = New System.Drawing.Size(58, 19)
-        Me.maininc_chi_edu_kind_school_val1.TabIndex = 9
-        '
-        'maininc_chi_edu_colleges_val_label1
-        '
-        Me.maininc_chi_edu_colleges_val_label1.AutoSize = True
-        Me.maininc_chi_edu_colleges_val_label1.Location = New System.Drawing.Point(620, 3)
-        Me.maininc_chi_edu_colleges_val_label1.Name = "maininc_chi_edu_colleges_val_label1"
-        Me.maininc_chi_edu_colleges_val_label1.Size = New System.Drawing.Size(100, 12)
-        Me.maininc_chi_edu_colleges_val_label1.TabIndex = 10
-        Me.maininc_chi_edu_colleges_val_label1.Text = "大学等"
-        '
-        'maininc_chi_edu_college_val_det_btn1
-        '
-        Me.maininc_chi_edu_college_val_det_btn1.Location = New System.Drawing.Point(570, 18)
-        Me.maininc_chi_edu_college_val_det_btn1.Name = "maininc_chi_edu_college_val_det_btn1"
-        Me.maininc_chi_edu_college_val_det_btn1.Size = New System.Drawing.Size(40, 21)
-        Me.maininc_chi_edu_college_val_det_btn1.TabIndex = 11
-        Me.maininc_chi_edu_college_val_det_btn1.Text = "詳細"
-        Me.maininc_chi_edu_college_val_det_btn1.UseVisualStyleBackColor = True
-        '
-        'maininc_chi_edu_college_val_label1
-        '
-        Me.maininc_chi_edu_college_val_label1.AutoSize = True
-        Me.maininc_chi_edu_college_val_label1.Location = New System.Drawing.Point(510, 3)
-        Me.maininc_chi_edu_college_val_label1.Name = "maininc_chi_edu_college_val_label1"
-        Me.maininc_chi_edu_college_val_label1.Size = New System.Drawing.Size(100, 12)
-        Me.maininc_chi_edu_college_val_label1.TabIndex = 12
-        Me.maininc_chi_edu_college_val_label1.Text = "大学"
-        '
-        'maininc_chi_edu_all_val_label1
-        '
-        Me.maininc_chi_edu_all_val_label1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_1BindingSource, "all_val", True))
-        Me.maininc_chi_edu_all_val_label1.Location = New System.Drawing.Point(3, 17)
-        Me.maininc_chi_edu_all_val_label1.Name = "maininc_chi_edu_all_val_label1"
-        Me.maininc_chi_edu_all_val_label1.Size = New System.Drawing.Size(80, 12)
-        Me.maininc_chi_edu_all_val_label1.TabIndex = 13
-        '
-        'maininc_chi_edu_ele_school_val1
-        '
-        Me.maininc_chi_edu_ele_school_val1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_1BindingSource, "ele_school_val", True))
-        Me.maininc_chi_edu_ele_school_val1.Location = New System.Drawing.Point(180, 19)
-        Me.maininc_chi_edu_ele_school_val1.Name = "maininc_chi_edu_ele_school_val1"
-        Me.maininc_chi_edu_ele_school_val1.Size = New System.Drawing.Size(58, 19)
-        Me.maininc_chi_edu_ele_school_val1.TabIndex = 14
-        '
-        'maininc_chi_edu_high_school_val1
-        '
-        Me.maininc_chi_edu_high_school_val1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_1BindingSource, "high_school_val", True))
-        Me.maininc_chi_edu_high_school_val1.Location = New System.Drawing.Point(400, 19)
-        Me.maininc_chi_edu_high_school_val1.Name = "maininc_chi_edu_high_school_val1"
-        Me.maininc_chi_edu_high_school_val1.Size = New System.Drawing.Size(58, 19)
-        Me.maininc_chi_edu_high_school_val1.TabIndex = 15
-        '
-        'maininc_chi_edu_mid_school_val1
-        '
-        Me.maininc_chi_edu_mid_school_val1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_1BindingSource, "mid_school_val", True))
-        Me.maininc_chi_edu_mid_school_val1.Location = New System.Drawing.Point(290, 19)
-        Me.maininc_chi_edu_mid_school_val1.Name = "maininc_chi_edu_mid_school_val1"
-        Me.maininc_chi_edu_mid_school_val1.Size = New System.Drawing.Size(58, 19)
-        Me.maininc_chi_edu_mid_school_val1.TabIndex = 16
-        '
-        'maininc_chi_edu_college_school_val1
-        '
-        Me.maininc_chi_edu_college_school_val1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_1BindingSource, "univ_school_val", True))
-        Me.maininc_chi_edu_college_school_val1.Location = New System.Drawing.Point(510, 19)
-        Me.maininc_chi_edu_college_school_val1.Name = "maininc_chi_edu_college_school_val1"
-        Me.maininc_chi_edu_college_school_val1.Size = New System.Drawing.Size(58, 19)
-        Me.maininc_chi_edu_college_school_val1.TabIndex = 17
-        '
-        'maininc_chi_edu_school_test_val_btn1
-        '
-        Me.maininc_chi_edu_school_test_val_btn1.Location = New System.Drawing.Point(620, 17)
-        Me.maininc_chi_edu_school_test_val_btn1.Name = "maininc_chi_edu_school_test_val_btn1"
-        Me.maininc_chi_edu_school_test_val_btn1.Size = New System.Drawing.Size(100, 23)
-        Me.maininc_chi_edu_school_test_val_btn1.TabIndex = 18
-        Me.maininc_chi_edu_school_test_val_btn1.Text = "教育費参考資料"
-        Me.maininc_chi_edu_school_test_val_btn1.UseVisualStyleBackColor = True
-        '
-        'maininc_chi_edu_all_val_panel1
-        '
-        Me.maininc_chi_edu_all_val_panel1.Controls.Add(Me.maininc_chi_edu_all_vals_label1)
-        Me.maininc_chi_edu_all_val_panel1.Controls.Add(Me.maininc_chi_edu_all_upval_label1)
-        Me.maininc_chi_edu_all_val_panel1.Location = New System.Drawing.Point(851, 74)
-        Me.maininc_chi_edu_all_val_panel1.Name = "maininc_chi_edu_all_val_panel1"
-        Me.maininc_chi_edu_all_val_panel1.Size = New System.Drawing.Size(91, 46)
-        Me.maininc_chi_edu_all_val_panel1.TabIndex = 11
-        '
-        'maininc_chi_edu_all_vals_label1
-        '
-        Me.maininc_chi_edu_all_vals_label1.AutoSize = True
-        Me.maininc_chi_edu_all_vals_label1.Location = New System.Drawing.Point(3, 3)
-        Me.maininc_chi_edu_all_vals_label1.Name = "maininc_chi_edu_all_vals_label1"
-        Me.maininc_chi_edu_all_vals_label1.Size = New System.Drawing.Size(60, 12)
-        Me.maininc_chi_edu_all_vals_label1.TabIndex = 0
-        Me.maininc_chi_edu_all_vals_label1.Text = "合計金額"
-        '
-        'maininc_chi_edu_all_upval_label1
-        '
-        Me.maininc_chi_edu_all_upval_label1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_1BindingSource, "upall_val", True))
-        Me.maininc_chi_edu_all_upval_label1.Location = New System.Drawing.Point(3, 30)
-        Me.maininc_chi_edu_all_upval_label1.Name = "maininc_chi_edu_all_upval_label1"
-        Me.maininc_chi_edu_all_upval_label1.Size = New System.Drawing.Size(80, 12)
-        Me.maininc_chi_edu_all_upval_label1.TabIndex = 1
+        Me.maininc_chi_edu_all_upval_label8.TabIndex = 2
         '
         'maininc_child_edu_all_panel
         '
         Me.maininc_child_edu_all_panel.Controls.Add(Me.maininc_child_edu_all_label)
         Me.maininc_child_edu_all_panel.Controls.Add(Me.maininc_child_edu_all_text)
+        Me.maininc_child_edu_all_panel.Dock = System.Windows.Forms.DockStyle.Top
         Me.maininc_child_edu_all_panel.Location = New System.Drawing.Point(6, 1062)
         Me.maininc_child_edu_all_panel.Name = "maininc_child_edu_all_panel"
         Me.maininc_child_edu_all_panel.Size = New System.Drawing.Size(202, 29)
@@ -3946,6 +4118,7 @@ Partial Class Form1
         'maininc_child_mar_panel
         '
         Me.maininc_child_mar_panel.Controls.Add(Me.maininc_child_mar_group)
+        Me.maininc_child_mar_panel.Dock = System.Windows.Forms.DockStyle.Top
         Me.maininc_child_mar_panel.Location = New System.Drawing.Point(3, 1118)
         Me.maininc_child_mar_panel.Name = "maininc_child_mar_panel"
         Me.maininc_child_mar_panel.Size = New System.Drawing.Size(969, 221)
@@ -3994,7 +4167,7 @@ Partial Class Form1
         Me.mainincchildmar_fsno_colum.HeaderText = "お子様"
         Me.mainincchildmar_fsno_colum.Name = "mainincchildmar_fsno_colum"
         Me.mainincchildmar_fsno_colum.ValueMember = "fam_name"
-        Me.mainincchildmar_fsno_colum.Width = 60
+        Me.mainincchildmar_fsno_colum.Width = 90
         '
         'mainincchildmar_hopeaidage_colum
         '
@@ -5097,8 +5270,8 @@ Partial Class Form1
         '
         'subinc_child_lifeeve_panel
         '
-        Me.subinc_child_lifeeve_panel.Controls.Add(Me.subinc_child_edu_panel)
         Me.subinc_child_lifeeve_panel.Controls.Add(Me.subinc_child_mar_panel)
+        Me.subinc_child_lifeeve_panel.Controls.Add(Me.subinc_child_edu_panel)
         Me.subinc_child_lifeeve_panel.Dock = System.Windows.Forms.DockStyle.Fill
         Me.subinc_child_lifeeve_panel.AutoScroll = True
         Me.subinc_child_lifeeve_panel.Name = "subinc_child_lifeeve_panel"
@@ -5106,27 +5279,35 @@ Partial Class Form1
         '
         'subinc_child_edu_panel
         '
+        Me.subinc_child_edu_panel.AutoSize = True
+        Me.subinc_child_edu_panel.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
         Me.subinc_child_edu_panel.Controls.Add(Me.subinc_child_edu_group)
+        Me.subinc_child_edu_panel.Dock = System.Windows.Forms.DockStyle.Top
         Me.subinc_child_edu_panel.Location = New System.Drawing.Point(3, 3)
         Me.subinc_child_edu_panel.Name = "subinc_child_edu_panel"
+        Me.subinc_child_edu_panel.Padding = New System.Windows.Forms.Padding(3, 3, 3, 3)
         Me.subinc_child_edu_panel.Size = New System.Drawing.Size(969, 1111)
         Me.subinc_child_edu_panel.TabIndex = 0
         '
         'subinc_child_edu_group
         '
+        Me.subinc_child_edu_group.AutoSize = True
+        Me.subinc_child_edu_group.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
         Me.subinc_child_edu_group.Controls.Add(Me.subinc_child_edu_chk)
         Me.subinc_child_edu_group.Controls.Add(Me.subinc_child_edu_kind_att_label)
-        Me.subinc_child_edu_group.Controls.Add(Me.subinc_chi_edu5)
+        Me.subinc_child_edu_group.Controls.Add(Me.subinc_child_edu_all_panel)
         Me.subinc_child_edu_group.Controls.Add(Me.subinc_chi_edu8)
         Me.subinc_child_edu_group.Controls.Add(Me.subinc_chi_edu7)
         Me.subinc_child_edu_group.Controls.Add(Me.subinc_chi_edu6)
+        Me.subinc_child_edu_group.Controls.Add(Me.subinc_chi_edu5)
         Me.subinc_child_edu_group.Controls.Add(Me.subinc_chi_edu4)
         Me.subinc_child_edu_group.Controls.Add(Me.subinc_chi_edu3)
         Me.subinc_child_edu_group.Controls.Add(Me.subinc_chi_edu2)
         Me.subinc_child_edu_group.Controls.Add(Me.subinc_chi_edu1)
-        Me.subinc_child_edu_group.Controls.Add(Me.subinc_child_edu_all_panel)
+        Me.subinc_child_edu_group.Dock = System.Windows.Forms.DockStyle.Top
         Me.subinc_child_edu_group.Location = New System.Drawing.Point(3, 3)
         Me.subinc_child_edu_group.Name = "subinc_child_edu_group"
+        Me.subinc_child_edu_group.Padding = New System.Windows.Forms.Padding(6, 25, 6, 6)
         Me.subinc_child_edu_group.Size = New System.Drawing.Size(963, 1101)
         Me.subinc_child_edu_group.TabIndex = 0
         Me.subinc_child_edu_group.TabStop = False
@@ -5152,6 +5333,1974 @@ Partial Class Form1
         Me.subinc_child_edu_kind_att_label.TabIndex = 1
         Me.subinc_child_edu_kind_att_label.Text = "※幼稚園から大学までの教育費を入力してください。"
         '
+        'subinc_chi_edu1
+        '
+        Me.subinc_chi_edu1.Controls.Add(Me.subinc_chi_edu_grade_label1)
+        Me.subinc_chi_edu1.Controls.Add(Me.subinc_chi_edu_year_label1)
+        Me.subinc_chi_edu1.Controls.Add(Me.subinc_chi_edu_year_text1)
+        Me.subinc_chi_edu1.Controls.Add(Me.subinc_chi_edu_status_label1)
+        Me.subinc_chi_edu1.Controls.Add(Me.subinc_chi_edu_status_combo1)
+        Me.subinc_chi_edu1.Controls.Add(Me.subinc_chi_edu_fs_age_label1)
+        Me.subinc_chi_edu1.Controls.Add(Me.subinc_chi_edu_age_label1)
+        Me.subinc_chi_edu1.Controls.Add(Me.subinc_chi_edu_fsno_label1)
+        Me.subinc_chi_edu1.Controls.Add(Me.subinc_chi_edu_fsno_text1)
+        Me.subinc_chi_edu1.Controls.Add(Me.subinc_chi_edu_school_val_panel1)
+        Me.subinc_chi_edu1.Controls.Add(Me.subinc_chi_edu_school_type_panel1)
+        Me.subinc_chi_edu1.Controls.Add(Me.subinc_chi_edu_all_val_panel1)
+        Me.subinc_chi_edu1.Dock = System.Windows.Forms.DockStyle.Top
+        Me.subinc_chi_edu1.Location = New System.Drawing.Point(6, 38)
+        Me.subinc_chi_edu1.Name = "subinc_chi_edu1"
+        Me.subinc_chi_edu1.Size = New System.Drawing.Size(951, 124)
+        Me.subinc_chi_edu1.TabIndex = 2
+        '
+        'subinc_chi_edu_grade_label1
+        '
+        Me.subinc_chi_edu_grade_label1.AutoSize = True
+        Me.subinc_chi_edu_grade_label1.Location = New System.Drawing.Point(413, 8)
+        Me.subinc_chi_edu_grade_label1.Name = "subinc_chi_edu_grade_label1"
+        Me.subinc_chi_edu_grade_label1.Size = New System.Drawing.Size(30, 12)
+        Me.subinc_chi_edu_grade_label1.TabIndex = 0
+        Me.subinc_chi_edu_grade_label1.Text = "年生"
+        '
+        'subinc_chi_edu_year_label1
+        '
+        Me.subinc_chi_edu_year_label1.AutoSize = True
+        Me.subinc_chi_edu_year_label1.Location = New System.Drawing.Point(351, 8)
+        Me.subinc_chi_edu_year_label1.Name = "subinc_chi_edu_year_label1"
+        Me.subinc_chi_edu_year_label1.Size = New System.Drawing.Size(30, 12)
+        Me.subinc_chi_edu_year_label1.TabIndex = 1
+        Me.subinc_chi_edu_year_label1.Text = "学年"
+        '
+        'subinc_chi_edu_year_text1
+        '
+        Me.subinc_chi_edu_year_text1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_1BindingSource, "sch_status_grade", True))
+        Me.subinc_chi_edu_year_text1.Location = New System.Drawing.Point(387, 8)
+        Me.subinc_chi_edu_year_text1.Name = "subinc_chi_edu_year_text1"
+        Me.subinc_chi_edu_year_text1.Size = New System.Drawing.Size(20, 12)
+        Me.subinc_chi_edu_year_text1.TabIndex = 2
+        '
+        'subinc_chi_edu_status_label1
+        '
+        Me.subinc_chi_edu_status_label1.AutoSize = True
+        Me.subinc_chi_edu_status_label1.Location = New System.Drawing.Point(229, 8)
+        Me.subinc_chi_edu_status_label1.Name = "subinc_chi_edu_status_label1"
+        Me.subinc_chi_edu_status_label1.Size = New System.Drawing.Size(50, 12)
+        Me.subinc_chi_edu_status_label1.TabIndex = 3
+        Me.subinc_chi_edu_status_label1.Text = "就学状況"
+        '
+        'subinc_chi_edu_status_combo1
+        '
+        Me.subinc_chi_edu_status_combo1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_1BindingSource, "sch_status_mno", True))
+        Me.subinc_chi_edu_status_combo1.Location = New System.Drawing.Point(285, 8)
+        Me.subinc_chi_edu_status_combo1.Name = "subinc_chi_edu_status_combo1"
+        Me.subinc_chi_edu_status_combo1.Size = New System.Drawing.Size(60, 12)
+        Me.subinc_chi_edu_status_combo1.TabIndex = 4
+        '
+        'subinc_chi_edu_fs_age_label1
+        '
+        Me.subinc_chi_edu_fs_age_label1.AutoSize = True
+        Me.subinc_chi_edu_fs_age_label1.Location = New System.Drawing.Point(183, 8)
+        Me.subinc_chi_edu_fs_age_label1.Name = "subinc_chi_edu_fs_age_label1"
+        Me.subinc_chi_edu_fs_age_label1.Size = New System.Drawing.Size(40, 12)
+        Me.subinc_chi_edu_fs_age_label1.TabIndex = 5
+        '
+        'subinc_chi_edu_age_label1
+        '
+        Me.subinc_chi_edu_age_label1.AutoSize = True
+        Me.subinc_chi_edu_age_label1.Location = New System.Drawing.Point(147, 8)
+        Me.subinc_chi_edu_age_label1.Name = "subinc_chi_edu_age_label1"
+        Me.subinc_chi_edu_age_label1.Size = New System.Drawing.Size(30, 12)
+        Me.subinc_chi_edu_age_label1.TabIndex = 6
+        Me.subinc_chi_edu_age_label1.Text = "年齢"
+        '
+        'subinc_chi_edu_fsno_label1
+        '
+        Me.subinc_chi_edu_fsno_label1.AutoSize = True
+        Me.subinc_chi_edu_fsno_label1.Location = New System.Drawing.Point(5, 8)
+        Me.subinc_chi_edu_fsno_label1.Name = "subinc_chi_edu_fsno_label1"
+        Me.subinc_chi_edu_fsno_label1.Size = New System.Drawing.Size(40, 12)
+        Me.subinc_chi_edu_fsno_label1.TabIndex = 7
+        Me.subinc_chi_edu_fsno_label1.Text = "お子様"
+        '
+        'subinc_chi_edu_fsno_text1
+        '
+        Me.subinc_chi_edu_fsno_text1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_1BindingSource, "child_edu_fs_no", True))
+        Me.subinc_chi_edu_fsno_text1.Location = New System.Drawing.Point(51, 8)
+        Me.subinc_chi_edu_fsno_text1.Name = "subinc_chi_edu_fsno_text1"
+        Me.subinc_chi_edu_fsno_text1.Size = New System.Drawing.Size(90, 12)
+        Me.subinc_chi_edu_fsno_text1.TabIndex = 8
+        '
+        'subinc_chi_edu_school_val_panel1
+        '
+        Me.subinc_chi_edu_school_val_panel1.Controls.Add(Me.subinc_chi_edu_ele_school_val1)
+        Me.subinc_chi_edu_school_val_panel1.Controls.Add(Me.subinc_chi_edu_high_school_val1)
+        Me.subinc_chi_edu_school_val_panel1.Controls.Add(Me.subinc_chi_edu_mid_school_val1)
+        Me.subinc_chi_edu_school_val_panel1.Controls.Add(Me.subinc_chi_edu_college_school_val1)
+        Me.subinc_chi_edu_school_val_panel1.Controls.Add(Me.subinc_chi_edu_kind_school_val1)
+        Me.subinc_chi_edu_school_val_panel1.Controls.Add(Me.subinc_chi_edu_colleges_val_label1)
+        Me.subinc_chi_edu_school_val_panel1.Controls.Add(Me.subinc_chi_edu_college_val_det_btn1)
+        Me.subinc_chi_edu_school_val_panel1.Controls.Add(Me.subinc_chi_edu_college_val_label1)
+        Me.subinc_chi_edu_school_val_panel1.Controls.Add(Me.subinc_chi_edu_high_val_det_btn1)
+        Me.subinc_chi_edu_school_val_panel1.Controls.Add(Me.subinc_chi_edu_high_val_label1)
+        Me.subinc_chi_edu_school_val_panel1.Controls.Add(Me.subinc_chi_edu_mid_val_det_btn1)
+        Me.subinc_chi_edu_school_val_panel1.Controls.Add(Me.subinc_chi_edu_mid_val_label1)
+        Me.subinc_chi_edu_school_val_panel1.Controls.Add(Me.subinc_chi_edu_ele_val_det_btn1)
+        Me.subinc_chi_edu_school_val_panel1.Controls.Add(Me.subinc_chi_edu_ele_val_label1)
+        Me.subinc_chi_edu_school_val_panel1.Controls.Add(Me.subinc_chi_edu_kind_val_det_btn1)
+        Me.subinc_chi_edu_school_val_panel1.Controls.Add(Me.subinc_chi_edu_kind_val_label1)
+        Me.subinc_chi_edu_school_val_panel1.Controls.Add(Me.subinc_chi_edu_school_val_label1)
+        Me.subinc_chi_edu_school_val_panel1.Controls.Add(Me.subinc_chi_edu_school_test_val_btn1)
+        Me.subinc_chi_edu_school_val_panel1.Location = New System.Drawing.Point(3, 74)
+        Me.subinc_chi_edu_school_val_panel1.Name = "subinc_chi_edu_school_val_panel1"
+        Me.subinc_chi_edu_school_val_panel1.Size = New System.Drawing.Size(845, 46)
+        Me.subinc_chi_edu_school_val_panel1.TabIndex = 9
+        '
+        'subinc_chi_edu_ele_school_val1
+        '
+        Me.subinc_chi_edu_ele_school_val1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_1BindingSource, "ele_school_val", True))
+        Me.subinc_chi_edu_ele_school_val1.Location = New System.Drawing.Point(180, 19)
+        Me.subinc_chi_edu_ele_school_val1.Name = "subinc_chi_edu_ele_school_val1"
+        Me.subinc_chi_edu_ele_school_val1.Size = New System.Drawing.Size(58, 19)
+        Me.subinc_chi_edu_ele_school_val1.TabIndex = 0
+        '
+        'subinc_chi_edu_high_school_val1
+        '
+        Me.subinc_chi_edu_high_school_val1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_1BindingSource, "high_school_val", True))
+        Me.subinc_chi_edu_high_school_val1.Location = New System.Drawing.Point(400, 19)
+        Me.subinc_chi_edu_high_school_val1.Name = "subinc_chi_edu_high_school_val1"
+        Me.subinc_chi_edu_high_school_val1.Size = New System.Drawing.Size(58, 19)
+        Me.subinc_chi_edu_high_school_val1.TabIndex = 1
+        '
+        'subinc_chi_edu_mid_school_val1
+        '
+        Me.subinc_chi_edu_mid_school_val1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_1BindingSource, "mid_school_val", True))
+        Me.subinc_chi_edu_mid_school_val1.Location = New System.Drawing.Point(290, 19)
+        Me.subinc_chi_edu_mid_school_val1.Name = "subinc_chi_edu_mid_school_val1"
+        Me.subinc_chi_edu_mid_school_val1.Size = New System.Drawing.Size(58, 19)
+        Me.subinc_chi_edu_mid_school_val1.TabIndex = 2
+        '
+        'subinc_chi_edu_college_school_val1
+        '
+        Me.subinc_chi_edu_college_school_val1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_1BindingSource, "univ_school_val", True))
+        Me.subinc_chi_edu_college_school_val1.Location = New System.Drawing.Point(510, 19)
+        Me.subinc_chi_edu_college_school_val1.Name = "subinc_chi_edu_college_school_val1"
+        Me.subinc_chi_edu_college_school_val1.Size = New System.Drawing.Size(58, 19)
+        Me.subinc_chi_edu_college_school_val1.TabIndex = 3
+        '
+        'subinc_chi_edu_kind_school_val1
+        '
+        Me.subinc_chi_edu_kind_school_val1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_1BindingSource, "kind_school_val", True))
+        Me.subinc_chi_edu_kind_school_val1.Location = New System.Drawing.Point(70, 19)
+        Me.subinc_chi_edu_kind_school_val1.Name = "subinc_chi_edu_kind_school_val1"
+        Me.subinc_chi_edu_kind_school_val1.Size = New System.Drawing.Size(58, 19)
+        Me.subinc_chi_edu_kind_school_val1.TabIndex = 4
+        '
+        'subinc_chi_edu_colleges_val_label1
+        '
+        Me.subinc_chi_edu_colleges_val_label1.AutoSize = True
+        Me.subinc_chi_edu_colleges_val_label1.Location = New System.Drawing.Point(620, 3)
+        Me.subinc_chi_edu_colleges_val_label1.Name = "subinc_chi_edu_colleges_val_label1"
+        Me.subinc_chi_edu_colleges_val_label1.Size = New System.Drawing.Size(100, 12)
+        Me.subinc_chi_edu_colleges_val_label1.TabIndex = 5
+        Me.subinc_chi_edu_colleges_val_label1.Text = "大学等"
+        '
+        'subinc_chi_edu_college_val_det_btn1
+        '
+        Me.subinc_chi_edu_college_val_det_btn1.Location = New System.Drawing.Point(570, 18)
+        Me.subinc_chi_edu_college_val_det_btn1.Name = "subinc_chi_edu_college_val_det_btn1"
+        Me.subinc_chi_edu_college_val_det_btn1.Size = New System.Drawing.Size(40, 21)
+        Me.subinc_chi_edu_college_val_det_btn1.TabIndex = 6
+        Me.subinc_chi_edu_college_val_det_btn1.Text = "詳細"
+        Me.subinc_chi_edu_college_val_det_btn1.UseVisualStyleBackColor = True
+        '
+        'subinc_chi_edu_college_val_label1
+        '
+        Me.subinc_chi_edu_college_val_label1.AutoSize = True
+        Me.subinc_chi_edu_college_val_label1.Location = New System.Drawing.Point(510, 3)
+        Me.subinc_chi_edu_college_val_label1.Name = "subinc_chi_edu_college_val_label1"
+        Me.subinc_chi_edu_college_val_label1.Size = New System.Drawing.Size(100, 12)
+        Me.subinc_chi_edu_college_val_label1.TabIndex = 7
+        Me.subinc_chi_edu_college_val_label1.Text = "大学"
+        '
+        'subinc_chi_edu_high_val_det_btn1
+        '
+        Me.subinc_chi_edu_high_val_det_btn1.Location = New System.Drawing.Point(460, 18)
+        Me.subinc_chi_edu_high_val_det_btn1.Name = "subinc_chi_edu_high_val_det_btn1"
+        Me.subinc_chi_edu_high_val_det_btn1.Size = New System.Drawing.Size(40, 21)
+        Me.subinc_chi_edu_high_val_det_btn1.TabIndex = 8
+        Me.subinc_chi_edu_high_val_det_btn1.Text = "詳細"
+        Me.subinc_chi_edu_high_val_det_btn1.UseVisualStyleBackColor = True
+        '
+        'subinc_chi_edu_high_val_label1
+        '
+        Me.subinc_chi_edu_high_val_label1.AutoSize = True
+        Me.subinc_chi_edu_high_val_label1.Location = New System.Drawing.Point(400, 3)
+        Me.subinc_chi_edu_high_val_label1.Name = "subinc_chi_edu_high_val_label1"
+        Me.subinc_chi_edu_high_val_label1.Size = New System.Drawing.Size(100, 12)
+        Me.subinc_chi_edu_high_val_label1.TabIndex = 9
+        Me.subinc_chi_edu_high_val_label1.Text = "高校"
+        '
+        'subinc_chi_edu_mid_val_det_btn1
+        '
+        Me.subinc_chi_edu_mid_val_det_btn1.Location = New System.Drawing.Point(350, 18)
+        Me.subinc_chi_edu_mid_val_det_btn1.Name = "subinc_chi_edu_mid_val_det_btn1"
+        Me.subinc_chi_edu_mid_val_det_btn1.Size = New System.Drawing.Size(40, 21)
+        Me.subinc_chi_edu_mid_val_det_btn1.TabIndex = 10
+        Me.subinc_chi_edu_mid_val_det_btn1.Text = "詳細"
+        Me.subinc_chi_edu_mid_val_det_btn1.UseVisualStyleBackColor = True
+        '
+        'subinc_chi_edu_mid_val_label1
+        '
+        Me.subinc_chi_edu_mid_val_label1.AutoSize = True
+        Me.subinc_chi_edu_mid_val_label1.Location = New System.Drawing.Point(290, 3)
+        Me.subinc_chi_edu_mid_val_label1.Name = "subinc_chi_edu_mid_val_label1"
+        Me.subinc_chi_edu_mid_val_label1.Size = New System.Drawing.Size(100, 12)
+        Me.subinc_chi_edu_mid_val_label1.TabIndex = 11
+        Me.subinc_chi_edu_mid_val_label1.Text = "中学校"
+        '
+        'subinc_chi_edu_ele_val_det_btn1
+        '
+        Me.subinc_chi_edu_ele_val_det_btn1.Location = New System.Drawing.Point(240, 18)
+        Me.subinc_chi_edu_ele_val_det_btn1.Name = "subinc_chi_edu_ele_val_det_btn1"
+        Me.subinc_chi_edu_ele_val_det_btn1.Size = New System.Drawing.Size(40, 21)
+        Me.subinc_chi_edu_ele_val_det_btn1.TabIndex = 12
+        Me.subinc_chi_edu_ele_val_det_btn1.Text = "詳細"
+        Me.subinc_chi_edu_ele_val_det_btn1.UseVisualStyleBackColor = True
+        '
+        'subinc_chi_edu_ele_val_label1
+        '
+        Me.subinc_chi_edu_ele_val_label1.AutoSize = True
+        Me.subinc_chi_edu_ele_val_label1.Location = New System.Drawing.Point(180, 3)
+        Me.subinc_chi_edu_ele_val_label1.Name = "subinc_chi_edu_ele_val_label1"
+        Me.subinc_chi_edu_ele_val_label1.Size = New System.Drawing.Size(100, 12)
+        Me.subinc_chi_edu_ele_val_label1.TabIndex = 13
+        Me.subinc_chi_edu_ele_val_label1.Text = "小学校"
+        '
+        'subinc_chi_edu_kind_val_det_btn1
+        '
+        Me.subinc_chi_edu_kind_val_det_btn1.Location = New System.Drawing.Point(130, 18)
+        Me.subinc_chi_edu_kind_val_det_btn1.Name = "subinc_chi_edu_kind_val_det_btn1"
+        Me.subinc_chi_edu_kind_val_det_btn1.Size = New System.Drawing.Size(40, 21)
+        Me.subinc_chi_edu_kind_val_det_btn1.TabIndex = 14
+        Me.subinc_chi_edu_kind_val_det_btn1.Text = "詳細"
+        Me.subinc_chi_edu_kind_val_det_btn1.UseVisualStyleBackColor = True
+        '
+        'subinc_chi_edu_kind_val_label1
+        '
+        Me.subinc_chi_edu_kind_val_label1.AutoSize = True
+        Me.subinc_chi_edu_kind_val_label1.Location = New System.Drawing.Point(70, 3)
+        Me.subinc_chi_edu_kind_val_label1.Name = "subinc_chi_edu_kind_val_label1"
+        Me.subinc_chi_edu_kind_val_label1.Size = New System.Drawing.Size(100, 12)
+        Me.subinc_chi_edu_kind_val_label1.TabIndex = 15
+        Me.subinc_chi_edu_kind_val_label1.Text = "幼稚園"
+        '
+        'subinc_chi_edu_school_val_label1
+        '
+        Me.subinc_chi_edu_school_val_label1.AutoSize = True
+        Me.subinc_chi_edu_school_val_label1.Location = New System.Drawing.Point(5, 24)
+        Me.subinc_chi_edu_school_val_label1.Name = "subinc_chi_edu_school_val_label1"
+        Me.subinc_chi_edu_school_val_label1.Size = New System.Drawing.Size(60, 12)
+        Me.subinc_chi_edu_school_val_label1.TabIndex = 16
+        Me.subinc_chi_edu_school_val_label1.Text = "教育費"
+        '
+        'subinc_chi_edu_school_test_val_btn1
+        '
+        Me.subinc_chi_edu_school_test_val_btn1.Location = New System.Drawing.Point(620, 17)
+        Me.subinc_chi_edu_school_test_val_btn1.Name = "subinc_chi_edu_school_test_val_btn1"
+        Me.subinc_chi_edu_school_test_val_btn1.Size = New System.Drawing.Size(100, 23)
+        Me.subinc_chi_edu_school_test_val_btn1.TabIndex = 17
+        Me.subinc_chi_edu_school_test_val_btn1.Text = "教育費参考資料"
+        Me.subinc_chi_edu_school_test_val_btn1.UseVisualStyleBackColor = True
+        '
+        'subinc_chi_edu_school_type_panel1
+        '
+        Me.subinc_chi_edu_school_type_panel1.Controls.Add(Me.subinc_chi_edu_area_mno1)
+        Me.subinc_chi_edu_school_type_panel1.Controls.Add(Me.subinc_chi_edu_area_label1)
+        Me.subinc_chi_edu_school_type_panel1.Controls.Add(Me.subinc_chi_edu_study_mno1)
+        Me.subinc_chi_edu_school_type_panel1.Controls.Add(Me.subinc_chi_edu_colleges_label1)
+        Me.subinc_chi_edu_school_type_panel1.Controls.Add(Me.subinc_chi_edu_college_mno1)
+        Me.subinc_chi_edu_school_type_panel1.Controls.Add(Me.subinc_chi_edu_high_school_mno1)
+        Me.subinc_chi_edu_school_type_panel1.Controls.Add(Me.subinc_chi_edu_mid_school_mno1)
+        Me.subinc_chi_edu_school_type_panel1.Controls.Add(Me.subinc_chi_edu_ele_school_mno1)
+        Me.subinc_chi_edu_school_type_panel1.Controls.Add(Me.subinc_chi_edu_kind_school_mno1)
+        Me.subinc_chi_edu_school_type_panel1.Controls.Add(Me.subinc_chi_edu_school_type_label1)
+        Me.subinc_chi_edu_school_type_panel1.Controls.Add(Me.subinc_chi_edu_college_label1)
+        Me.subinc_chi_edu_school_type_panel1.Controls.Add(Me.subinc_chi_edu_high_school_label1)
+        Me.subinc_chi_edu_school_type_panel1.Controls.Add(Me.subinc_chi_edu_mid_school_label1)
+        Me.subinc_chi_edu_school_type_panel1.Controls.Add(Me.subinc_chi_edu_ele_school_label1)
+        Me.subinc_chi_edu_school_type_panel1.Controls.Add(Me.subinc_chi_edu_kind_school_label1)
+        Me.subinc_chi_edu_school_type_panel1.Location = New System.Drawing.Point(3, 26)
+        Me.subinc_chi_edu_school_type_panel1.Name = "subinc_chi_edu_school_type_panel1"
+        Me.subinc_chi_edu_school_type_panel1.Size = New System.Drawing.Size(941, 46)
+        Me.subinc_chi_edu_school_type_panel1.TabIndex = 10
+        '
+        'subinc_chi_edu_area_mno1
+        '
+        Me.subinc_chi_edu_area_mno1.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl4_1BindingSource, "area_mno", True))
+        Me.subinc_chi_edu_area_mno1.DataSource = Me.Areamst4BindingSource1
+        Me.subinc_chi_edu_area_mno1.DisplayMember = "area_name"
+        Me.subinc_chi_edu_area_mno1.FormattingEnabled = True
+        Me.subinc_chi_edu_area_mno1.Location = New System.Drawing.Point(730, 19)
+        Me.subinc_chi_edu_area_mno1.Name = "subinc_chi_edu_area_mno1"
+        Me.subinc_chi_edu_area_mno1.Size = New System.Drawing.Size(100, 20)
+        Me.subinc_chi_edu_area_mno1.TabIndex = 0
+        Me.subinc_chi_edu_area_mno1.ValueMember = "area_name"
+        '
+        'subinc_chi_edu_area_label1
+        '
+        Me.subinc_chi_edu_area_label1.AutoSize = True
+        Me.subinc_chi_edu_area_label1.Location = New System.Drawing.Point(730, 3)
+        Me.subinc_chi_edu_area_label1.Name = "subinc_chi_edu_area_label1"
+        Me.subinc_chi_edu_area_label1.Size = New System.Drawing.Size(100, 12)
+        Me.subinc_chi_edu_area_label1.TabIndex = 1
+        Me.subinc_chi_edu_area_label1.Text = "住まい"
+        '
+        'subinc_chi_edu_study_mno1
+        '
+        Me.subinc_chi_edu_study_mno1.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl4_1BindingSource, "study_mno", True))
+        Me.subinc_chi_edu_study_mno1.DataSource = Me.Studymst4BindingSource1
+        Me.subinc_chi_edu_study_mno1.DisplayMember = "study_name"
+        Me.subinc_chi_edu_study_mno1.FormattingEnabled = True
+        Me.subinc_chi_edu_study_mno1.Location = New System.Drawing.Point(620, 19)
+        Me.subinc_chi_edu_study_mno1.Name = "subinc_chi_edu_study_mno1"
+        Me.subinc_chi_edu_study_mno1.Size = New System.Drawing.Size(100, 20)
+        Me.subinc_chi_edu_study_mno1.TabIndex = 2
+        Me.subinc_chi_edu_study_mno1.ValueMember = "study_name"
+        '
+        'subinc_chi_edu_colleges_label1
+        '
+        Me.subinc_chi_edu_colleges_label1.AutoSize = True
+        Me.subinc_chi_edu_colleges_label1.Location = New System.Drawing.Point(620, 3)
+        Me.subinc_chi_edu_colleges_label1.Name = "subinc_chi_edu_colleges_label1"
+        Me.subinc_chi_edu_colleges_label1.Size = New System.Drawing.Size(100, 12)
+        Me.subinc_chi_edu_colleges_label1.TabIndex = 3
+        Me.subinc_chi_edu_colleges_label1.Text = "学部"
+        '
+        'subinc_chi_edu_college_mno1
+        '
+        Me.subinc_chi_edu_college_mno1.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl4_1BindingSource, "collenge_mno", True))
+        Me.subinc_chi_edu_college_mno1.DataSource = Me.Collengemst4BindingSource1
+        Me.subinc_chi_edu_college_mno1.DisplayMember = "collenge_name"
+        Me.subinc_chi_edu_college_mno1.FormattingEnabled = True
+        Me.subinc_chi_edu_college_mno1.Location = New System.Drawing.Point(510, 19)
+        Me.subinc_chi_edu_college_mno1.Name = "subinc_chi_edu_college_mno1"
+        Me.subinc_chi_edu_college_mno1.Size = New System.Drawing.Size(100, 20)
+        Me.subinc_chi_edu_college_mno1.TabIndex = 4
+        Me.subinc_chi_edu_college_mno1.ValueMember = "collenge_name"
+        '
+        'subinc_chi_edu_high_school_mno1
+        '
+        Me.subinc_chi_edu_high_school_mno1.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl4_1BindingSource, "high_school_mno", True))
+        Me.subinc_chi_edu_high_school_mno1.DataSource = Me.SchoolmstsiBindingSource
+        Me.subinc_chi_edu_high_school_mno1.DisplayMember = "school_name"
+        Me.subinc_chi_edu_high_school_mno1.FormattingEnabled = True
+        Me.subinc_chi_edu_high_school_mno1.Location = New System.Drawing.Point(400, 19)
+        Me.subinc_chi_edu_high_school_mno1.Name = "subinc_chi_edu_high_school_mno1"
+        Me.subinc_chi_edu_high_school_mno1.Size = New System.Drawing.Size(100, 20)
+        Me.subinc_chi_edu_high_school_mno1.TabIndex = 5
+        Me.subinc_chi_edu_high_school_mno1.ValueMember = "school_name"
+        '
+        'subinc_chi_edu_mid_school_mno1
+        '
+        Me.subinc_chi_edu_mid_school_mno1.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl4_1BindingSource, "mid_school_mno", True))
+        Me.subinc_chi_edu_mid_school_mno1.DataSource = Me.Schoolmstsi1BindingSource1
+        Me.subinc_chi_edu_mid_school_mno1.DisplayMember = "school_name"
+        Me.subinc_chi_edu_mid_school_mno1.FormattingEnabled = True
+        Me.subinc_chi_edu_mid_school_mno1.Location = New System.Drawing.Point(290, 19)
+        Me.subinc_chi_edu_mid_school_mno1.Name = "subinc_chi_edu_mid_school_mno1"
+        Me.subinc_chi_edu_mid_school_mno1.Size = New System.Drawing.Size(100, 20)
+        Me.subinc_chi_edu_mid_school_mno1.TabIndex = 6
+        Me.subinc_chi_edu_mid_school_mno1.ValueMember = "school_name"
+        '
+        'subinc_chi_edu_ele_school_mno1
+        '
+        Me.subinc_chi_edu_ele_school_mno1.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl4_1BindingSource, "ele_school_mno", True))
+        Me.subinc_chi_edu_ele_school_mno1.DataSource = Me.Schoolmstsi2BindingSource1
+        Me.subinc_chi_edu_ele_school_mno1.DisplayMember = "school_name"
+        Me.subinc_chi_edu_ele_school_mno1.FormattingEnabled = True
+        Me.subinc_chi_edu_ele_school_mno1.Location = New System.Drawing.Point(180, 19)
+        Me.subinc_chi_edu_ele_school_mno1.Name = "subinc_chi_edu_ele_school_mno1"
+        Me.subinc_chi_edu_ele_school_mno1.Size = New System.Drawing.Size(100, 20)
+        Me.subinc_chi_edu_ele_school_mno1.TabIndex = 7
+        Me.subinc_chi_edu_ele_school_mno1.ValueMember = "school_name"
+        '
+        'subinc_chi_edu_kind_school_mno1
+        '
+        Me.subinc_chi_edu_kind_school_mno1.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl4_1BindingSource, "kind_school_mno", True))
+        Me.subinc_chi_edu_kind_school_mno1.DataSource = Me.Schoolmstsi3BindingSource1
+        Me.subinc_chi_edu_kind_school_mno1.DisplayMember = "school_name"
+        Me.subinc_chi_edu_kind_school_mno1.FormattingEnabled = True
+        Me.subinc_chi_edu_kind_school_mno1.Location = New System.Drawing.Point(70, 19)
+        Me.subinc_chi_edu_kind_school_mno1.Name = "subinc_chi_edu_kind_school_mno1"
+        Me.subinc_chi_edu_kind_school_mno1.Size = New System.Drawing.Size(100, 20)
+        Me.subinc_chi_edu_kind_school_mno1.TabIndex = 8
+        Me.subinc_chi_edu_kind_school_mno1.ValueMember = "school_name"
+        '
+        'subinc_chi_edu_school_type_label1
+        '
+        Me.subinc_chi_edu_school_type_label1.AutoSize = True
+        Me.subinc_chi_edu_school_type_label1.Location = New System.Drawing.Point(5, 24)
+        Me.subinc_chi_edu_school_type_label1.Name = "subinc_chi_edu_school_type_label1"
+        Me.subinc_chi_edu_school_type_label1.Size = New System.Drawing.Size(60, 12)
+        Me.subinc_chi_edu_school_type_label1.TabIndex = 9
+        Me.subinc_chi_edu_school_type_label1.Text = "学校種別"
+        '
+        'subinc_chi_edu_college_label1
+        '
+        Me.subinc_chi_edu_college_label1.AutoSize = True
+        Me.subinc_chi_edu_college_label1.Location = New System.Drawing.Point(510, 3)
+        Me.subinc_chi_edu_college_label1.Name = "subinc_chi_edu_college_label1"
+        Me.subinc_chi_edu_college_label1.Size = New System.Drawing.Size(100, 12)
+        Me.subinc_chi_edu_college_label1.TabIndex = 10
+        Me.subinc_chi_edu_college_label1.Text = "大学"
+        '
+        'subinc_chi_edu_high_school_label1
+        '
+        Me.subinc_chi_edu_high_school_label1.AutoSize = True
+        Me.subinc_chi_edu_high_school_label1.Location = New System.Drawing.Point(400, 3)
+        Me.subinc_chi_edu_high_school_label1.Name = "subinc_chi_edu_high_school_label1"
+        Me.subinc_chi_edu_high_school_label1.Size = New System.Drawing.Size(100, 12)
+        Me.subinc_chi_edu_high_school_label1.TabIndex = 11
+        Me.subinc_chi_edu_high_school_label1.Text = "高校"
+        '
+        'subinc_chi_edu_mid_school_label1
+        '
+        Me.subinc_chi_edu_mid_school_label1.AutoSize = True
+        Me.subinc_chi_edu_mid_school_label1.Location = New System.Drawing.Point(290, 3)
+        Me.subinc_chi_edu_mid_school_label1.Name = "subinc_chi_edu_mid_school_label1"
+        Me.subinc_chi_edu_mid_school_label1.Size = New System.Drawing.Size(100, 12)
+        Me.subinc_chi_edu_mid_school_label1.TabIndex = 12
+        Me.subinc_chi_edu_mid_school_label1.Text = "中学校"
+        '
+        'subinc_chi_edu_ele_school_label1
+        '
+        Me.subinc_chi_edu_ele_school_label1.AutoSize = True
+        Me.subinc_chi_edu_ele_school_label1.Location = New System.Drawing.Point(180, 3)
+        Me.subinc_chi_edu_ele_school_label1.Name = "subinc_chi_edu_ele_school_label1"
+        Me.subinc_chi_edu_ele_school_label1.Size = New System.Drawing.Size(100, 12)
+        Me.subinc_chi_edu_ele_school_label1.TabIndex = 13
+        Me.subinc_chi_edu_ele_school_label1.Text = "小学校"
+        '
+        'subinc_chi_edu_kind_school_label1
+        '
+        Me.subinc_chi_edu_kind_school_label1.AutoSize = True
+        Me.subinc_chi_edu_kind_school_label1.Location = New System.Drawing.Point(70, 3)
+        Me.subinc_chi_edu_kind_school_label1.Name = "subinc_chi_edu_kind_school_label1"
+        Me.subinc_chi_edu_kind_school_label1.Size = New System.Drawing.Size(100, 12)
+        Me.subinc_chi_edu_kind_school_label1.TabIndex = 14
+        Me.subinc_chi_edu_kind_school_label1.Text = "幼稚園"
+        '
+        'subinc_chi_edu_all_val_panel1
+        '
+        Me.subinc_chi_edu_all_val_panel1.Controls.Add(Me.subinc_chi_edu_all_val_label1)
+        Me.subinc_chi_edu_all_val_panel1.Controls.Add(Me.subinc_chi_edu_all_upval_label1)
+        Me.subinc_chi_edu_all_val_panel1.Controls.Add(Me.subinc_chi_edu_all_vals_label1)
+        Me.subinc_chi_edu_all_val_panel1.Location = New System.Drawing.Point(851, 74)
+        Me.subinc_chi_edu_all_val_panel1.Name = "subinc_chi_edu_all_val_panel1"
+        Me.subinc_chi_edu_all_val_panel1.Size = New System.Drawing.Size(91, 46)
+        Me.subinc_chi_edu_all_val_panel1.TabIndex = 11
+        '
+        'subinc_chi_edu_all_val_label1
+        '
+        Me.subinc_chi_edu_all_val_label1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_1BindingSource, "all_val", True))
+        Me.subinc_chi_edu_all_val_label1.Location = New System.Drawing.Point(3, 17)
+        Me.subinc_chi_edu_all_val_label1.Name = "subinc_chi_edu_all_val_label1"
+        Me.subinc_chi_edu_all_val_label1.Size = New System.Drawing.Size(80, 12)
+        Me.subinc_chi_edu_all_val_label1.TabIndex = 0
+        '
+        'subinc_chi_edu_all_upval_label1
+        '
+        Me.subinc_chi_edu_all_upval_label1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_1BindingSource, "upall_val", True))
+        Me.subinc_chi_edu_all_upval_label1.Location = New System.Drawing.Point(3, 30)
+        Me.subinc_chi_edu_all_upval_label1.Name = "subinc_chi_edu_all_upval_label1"
+        Me.subinc_chi_edu_all_upval_label1.Size = New System.Drawing.Size(80, 12)
+        Me.subinc_chi_edu_all_upval_label1.TabIndex = 1
+        '
+        'subinc_chi_edu_all_vals_label1
+        '
+        Me.subinc_chi_edu_all_vals_label1.AutoSize = True
+        Me.subinc_chi_edu_all_vals_label1.Location = New System.Drawing.Point(3, 3)
+        Me.subinc_chi_edu_all_vals_label1.Name = "subinc_chi_edu_all_vals_label1"
+        Me.subinc_chi_edu_all_vals_label1.Size = New System.Drawing.Size(60, 12)
+        Me.subinc_chi_edu_all_vals_label1.TabIndex = 2
+        Me.subinc_chi_edu_all_vals_label1.Text = "合計金額"
+        '
+        'subinc_chi_edu2
+        '
+        Me.subinc_chi_edu2.Controls.Add(Me.subinc_chi_edu_grade_label2)
+        Me.subinc_chi_edu2.Controls.Add(Me.subinc_chi_edu_year_label2)
+        Me.subinc_chi_edu2.Controls.Add(Me.subinc_chi_edu_year_text2)
+        Me.subinc_chi_edu2.Controls.Add(Me.subinc_chi_edu_status_label2)
+        Me.subinc_chi_edu2.Controls.Add(Me.subinc_chi_edu_status_combo2)
+        Me.subinc_chi_edu2.Controls.Add(Me.subinc_chi_edu_fs_age_label2)
+        Me.subinc_chi_edu2.Controls.Add(Me.subinc_chi_edu_age_label2)
+        Me.subinc_chi_edu2.Controls.Add(Me.subinc_chi_edu_fsno_label2)
+        Me.subinc_chi_edu2.Controls.Add(Me.subinc_chi_edu_fsno_text2)
+        Me.subinc_chi_edu2.Controls.Add(Me.subinc_chi_edu_school_val_panel2)
+        Me.subinc_chi_edu2.Controls.Add(Me.subinc_chi_edu_school_type_panel2)
+        Me.subinc_chi_edu2.Controls.Add(Me.subinc_chi_edu_all_val_panel2)
+        Me.subinc_chi_edu2.Dock = System.Windows.Forms.DockStyle.Top
+        Me.subinc_chi_edu2.Location = New System.Drawing.Point(6, 166)
+        Me.subinc_chi_edu2.Name = "subinc_chi_edu2"
+        Me.subinc_chi_edu2.Size = New System.Drawing.Size(951, 124)
+        Me.subinc_chi_edu2.TabIndex = 3
+        '
+        'subinc_chi_edu_grade_label2
+        '
+        Me.subinc_chi_edu_grade_label2.AutoSize = True
+        Me.subinc_chi_edu_grade_label2.Location = New System.Drawing.Point(413, 8)
+        Me.subinc_chi_edu_grade_label2.Name = "subinc_chi_edu_grade_label2"
+        Me.subinc_chi_edu_grade_label2.Size = New System.Drawing.Size(30, 12)
+        Me.subinc_chi_edu_grade_label2.TabIndex = 0
+        Me.subinc_chi_edu_grade_label2.Text = "年生"
+        '
+        'subinc_chi_edu_year_label2
+        '
+        Me.subinc_chi_edu_year_label2.AutoSize = True
+        Me.subinc_chi_edu_year_label2.Location = New System.Drawing.Point(351, 8)
+        Me.subinc_chi_edu_year_label2.Name = "subinc_chi_edu_year_label2"
+        Me.subinc_chi_edu_year_label2.Size = New System.Drawing.Size(30, 12)
+        Me.subinc_chi_edu_year_label2.TabIndex = 1
+        Me.subinc_chi_edu_year_label2.Text = "学年"
+        '
+        'subinc_chi_edu_year_text2
+        '
+        Me.subinc_chi_edu_year_text2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_2BindingSource, "sch_status_grade", True))
+        Me.subinc_chi_edu_year_text2.Location = New System.Drawing.Point(387, 8)
+        Me.subinc_chi_edu_year_text2.Name = "subinc_chi_edu_year_text2"
+        Me.subinc_chi_edu_year_text2.Size = New System.Drawing.Size(20, 12)
+        Me.subinc_chi_edu_year_text2.TabIndex = 2
+        '
+        'subinc_chi_edu_status_label2
+        '
+        Me.subinc_chi_edu_status_label2.AutoSize = True
+        Me.subinc_chi_edu_status_label2.Location = New System.Drawing.Point(229, 8)
+        Me.subinc_chi_edu_status_label2.Name = "subinc_chi_edu_status_label2"
+        Me.subinc_chi_edu_status_label2.Size = New System.Drawing.Size(50, 12)
+        Me.subinc_chi_edu_status_label2.TabIndex = 3
+        Me.subinc_chi_edu_status_label2.Text = "就学状況"
+        '
+        'subinc_chi_edu_status_combo2
+        '
+        Me.subinc_chi_edu_status_combo2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_2BindingSource, "sch_status_mno", True))
+        Me.subinc_chi_edu_status_combo2.Location = New System.Drawing.Point(285, 8)
+        Me.subinc_chi_edu_status_combo2.Name = "subinc_chi_edu_status_combo2"
+        Me.subinc_chi_edu_status_combo2.Size = New System.Drawing.Size(60, 12)
+        Me.subinc_chi_edu_status_combo2.TabIndex = 4
+        '
+        'subinc_chi_edu_fs_age_label2
+        '
+        Me.subinc_chi_edu_fs_age_label2.AutoSize = True
+        Me.subinc_chi_edu_fs_age_label2.Location = New System.Drawing.Point(183, 8)
+        Me.subinc_chi_edu_fs_age_label2.Name = "subinc_chi_edu_fs_age_label2"
+        Me.subinc_chi_edu_fs_age_label2.Size = New System.Drawing.Size(40, 12)
+        Me.subinc_chi_edu_fs_age_label2.TabIndex = 5
+        '
+        'subinc_chi_edu_age_label2
+        '
+        Me.subinc_chi_edu_age_label2.AutoSize = True
+        Me.subinc_chi_edu_age_label2.Location = New System.Drawing.Point(147, 8)
+        Me.subinc_chi_edu_age_label2.Name = "subinc_chi_edu_age_label2"
+        Me.subinc_chi_edu_age_label2.Size = New System.Drawing.Size(30, 12)
+        Me.subinc_chi_edu_age_label2.TabIndex = 6
+        Me.subinc_chi_edu_age_label2.Text = "年齢"
+        '
+        'subinc_chi_edu_fsno_label2
+        '
+        Me.subinc_chi_edu_fsno_label2.AutoSize = True
+        Me.subinc_chi_edu_fsno_label2.Location = New System.Drawing.Point(5, 8)
+        Me.subinc_chi_edu_fsno_label2.Name = "subinc_chi_edu_fsno_label2"
+        Me.subinc_chi_edu_fsno_label2.Size = New System.Drawing.Size(40, 12)
+        Me.subinc_chi_edu_fsno_label2.TabIndex = 7
+        Me.subinc_chi_edu_fsno_label2.Text = "お子様"
+        '
+        'subinc_chi_edu_fsno_text2
+        '
+        Me.subinc_chi_edu_fsno_text2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_2BindingSource, "child_edu_fs_no", True))
+        Me.subinc_chi_edu_fsno_text2.Location = New System.Drawing.Point(51, 8)
+        Me.subinc_chi_edu_fsno_text2.Name = "subinc_chi_edu_fsno_text2"
+        Me.subinc_chi_edu_fsno_text2.Size = New System.Drawing.Size(90, 12)
+        Me.subinc_chi_edu_fsno_text2.TabIndex = 8
+        '
+        'subinc_chi_edu_school_val_panel2
+        '
+        Me.subinc_chi_edu_school_val_panel2.Controls.Add(Me.subinc_chi_edu_ele_school_val2)
+        Me.subinc_chi_edu_school_val_panel2.Controls.Add(Me.subinc_chi_edu_mid_school_val2)
+        Me.subinc_chi_edu_school_val_panel2.Controls.Add(Me.subinc_chi_edu_high_school_val2)
+        Me.subinc_chi_edu_school_val_panel2.Controls.Add(Me.subinc_chi_edu_college_school_val2)
+        Me.subinc_chi_edu_school_val_panel2.Controls.Add(Me.subinc_chi_edu_kind_school_val2)
+        Me.subinc_chi_edu_school_val_panel2.Controls.Add(Me.subinc_chi_edu_colleges_val_label2)
+        Me.subinc_chi_edu_school_val_panel2.Controls.Add(Me.subinc_chi_edu_college_val_det_btn2)
+        Me.subinc_chi_edu_school_val_panel2.Controls.Add(Me.subinc_chi_edu_college_val_label2)
+        Me.subinc_chi_edu_school_val_panel2.Controls.Add(Me.subinc_chi_edu_high_val_det_btn2)
+        Me.subinc_chi_edu_school_val_panel2.Controls.Add(Me.subinc_chi_edu_high_val_label2)
+        Me.subinc_chi_edu_school_val_panel2.Controls.Add(Me.subinc_chi_edu_mid_val_det_btn2)
+        Me.subinc_chi_edu_school_val_panel2.Controls.Add(Me.subinc_chi_edu_mid_val_label2)
+        Me.subinc_chi_edu_school_val_panel2.Controls.Add(Me.subinc_chi_edu_ele_val_det_btn2)
+        Me.subinc_chi_edu_school_val_panel2.Controls.Add(Me.subinc_chi_edu_ele_val_label2)
+        Me.subinc_chi_edu_school_val_panel2.Controls.Add(Me.subinc_chi_edu_kind_val_det_btn2)
+        Me.subinc_chi_edu_school_val_panel2.Controls.Add(Me.subinc_chi_edu_kind_val_label2)
+        Me.subinc_chi_edu_school_val_panel2.Controls.Add(Me.subinc_chi_edu_school_val_label2)
+        Me.subinc_chi_edu_school_val_panel2.Controls.Add(Me.subinc_chi_edu_school_test_val_btn2)
+        Me.subinc_chi_edu_school_val_panel2.Location = New System.Drawing.Point(3, 74)
+        Me.subinc_chi_edu_school_val_panel2.Name = "subinc_chi_edu_school_val_panel2"
+        Me.subinc_chi_edu_school_val_panel2.Size = New System.Drawing.Size(845, 46)
+        Me.subinc_chi_edu_school_val_panel2.TabIndex = 9
+        '
+        'subinc_chi_edu_ele_school_val2
+        '
+        Me.subinc_chi_edu_ele_school_val2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_2BindingSource, "ele_school_val", True))
+        Me.subinc_chi_edu_ele_school_val2.Location = New System.Drawing.Point(180, 19)
+        Me.subinc_chi_edu_ele_school_val2.Name = "subinc_chi_edu_ele_school_val2"
+        Me.subinc_chi_edu_ele_school_val2.Size = New System.Drawing.Size(58, 19)
+        Me.subinc_chi_edu_ele_school_val2.TabIndex = 0
+        '
+        'subinc_chi_edu_mid_school_val2
+        '
+        Me.subinc_chi_edu_mid_school_val2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_2BindingSource, "mid_school_val", True))
+        Me.subinc_chi_edu_mid_school_val2.Location = New System.Drawing.Point(290, 19)
+        Me.subinc_chi_edu_mid_school_val2.Name = "subinc_chi_edu_mid_school_val2"
+        Me.subinc_chi_edu_mid_school_val2.Size = New System.Drawing.Size(58, 19)
+        Me.subinc_chi_edu_mid_school_val2.TabIndex = 1
+        '
+        'subinc_chi_edu_high_school_val2
+        '
+        Me.subinc_chi_edu_high_school_val2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_2BindingSource, "high_school_val", True))
+        Me.subinc_chi_edu_high_school_val2.Location = New System.Drawing.Point(400, 19)
+        Me.subinc_chi_edu_high_school_val2.Name = "subinc_chi_edu_high_school_val2"
+        Me.subinc_chi_edu_high_school_val2.Size = New System.Drawing.Size(58, 19)
+        Me.subinc_chi_edu_high_school_val2.TabIndex = 2
+        '
+        'subinc_chi_edu_college_school_val2
+        '
+        Me.subinc_chi_edu_college_school_val2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_2BindingSource, "univ_school_val", True))
+        Me.subinc_chi_edu_college_school_val2.Location = New System.Drawing.Point(510, 19)
+        Me.subinc_chi_edu_college_school_val2.Name = "subinc_chi_edu_college_school_val2"
+        Me.subinc_chi_edu_college_school_val2.Size = New System.Drawing.Size(58, 19)
+        Me.subinc_chi_edu_college_school_val2.TabIndex = 3
+        '
+        'subinc_chi_edu_kind_school_val2
+        '
+        Me.subinc_chi_edu_kind_school_val2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_2BindingSource, "kind_school_val", True))
+        Me.subinc_chi_edu_kind_school_val2.Location = New System.Drawing.Point(70, 19)
+        Me.subinc_chi_edu_kind_school_val2.Name = "subinc_chi_edu_kind_school_val2"
+        Me.subinc_chi_edu_kind_school_val2.Size = New System.Drawing.Size(58, 19)
+        Me.subinc_chi_edu_kind_school_val2.TabIndex = 4
+        '
+        'subinc_chi_edu_colleges_val_label2
+        '
+        Me.subinc_chi_edu_colleges_val_label2.AutoSize = True
+        Me.subinc_chi_edu_colleges_val_label2.Location = New System.Drawing.Point(620, 3)
+        Me.subinc_chi_edu_colleges_val_label2.Name = "subinc_chi_edu_colleges_val_label2"
+        Me.subinc_chi_edu_colleges_val_label2.Size = New System.Drawing.Size(100, 12)
+        Me.subinc_chi_edu_colleges_val_label2.TabIndex = 5
+        Me.subinc_chi_edu_colleges_val_label2.Text = "大学等"
+        '
+        'subinc_chi_edu_college_val_det_btn2
+        '
+        Me.subinc_chi_edu_college_val_det_btn2.Location = New System.Drawing.Point(570, 18)
+        Me.subinc_chi_edu_college_val_det_btn2.Name = "subinc_chi_edu_college_val_det_btn2"
+        Me.subinc_chi_edu_college_val_det_btn2.Size = New System.Drawing.Size(40, 21)
+        Me.subinc_chi_edu_college_val_det_btn2.TabIndex = 6
+        Me.subinc_chi_edu_college_val_det_btn2.Text = "詳細"
+        Me.subinc_chi_edu_college_val_det_btn2.UseVisualStyleBackColor = True
+        '
+        'subinc_chi_edu_college_val_label2
+        '
+        Me.subinc_chi_edu_college_val_label2.AutoSize = True
+        Me.subinc_chi_edu_college_val_label2.Location = New System.Drawing.Point(510, 3)
+        Me.subinc_chi_edu_college_val_label2.Name = "subinc_chi_edu_college_val_label2"
+        Me.subinc_chi_edu_college_val_label2.Size = New System.Drawing.Size(100, 12)
+        Me.subinc_chi_edu_college_val_label2.TabIndex = 7
+        Me.subinc_chi_edu_college_val_label2.Text = "大学"
+        '
+        'subinc_chi_edu_high_val_det_btn2
+        '
+        Me.subinc_chi_edu_high_val_det_btn2.Location = New System.Drawing.Point(460, 18)
+        Me.subinc_chi_edu_high_val_det_btn2.Name = "subinc_chi_edu_high_val_det_btn2"
+        Me.subinc_chi_edu_high_val_det_btn2.Size = New System.Drawing.Size(40, 21)
+        Me.subinc_chi_edu_high_val_det_btn2.TabIndex = 8
+        Me.subinc_chi_edu_high_val_det_btn2.Text = "詳細"
+        Me.subinc_chi_edu_high_val_det_btn2.UseVisualStyleBackColor = True
+        '
+        'subinc_chi_edu_high_val_label2
+        '
+        Me.subinc_chi_edu_high_val_label2.AutoSize = True
+        Me.subinc_chi_edu_high_val_label2.Location = New System.Drawing.Point(400, 3)
+        Me.subinc_chi_edu_high_val_label2.Name = "subinc_chi_edu_high_val_label2"
+        Me.subinc_chi_edu_high_val_label2.Size = New System.Drawing.Size(100, 12)
+        Me.subinc_chi_edu_high_val_label2.TabIndex = 9
+        Me.subinc_chi_edu_high_val_label2.Text = "高校"
+        '
+        'subinc_chi_edu_mid_val_det_btn2
+        '
+        Me.subinc_chi_edu_mid_val_det_btn2.Location = New System.Drawing.Point(350, 18)
+        Me.subinc_chi_edu_mid_val_det_btn2.Name = "subinc_chi_edu_mid_val_det_btn2"
+        Me.subinc_chi_edu_mid_val_det_btn2.Size = New System.Drawing.Size(40, 21)
+        Me.subinc_chi_edu_mid_val_det_btn2.TabIndex = 10
+        Me.subinc_chi_edu_mid_val_det_btn2.Text = "詳細"
+        Me.subinc_chi_edu_mid_val_det_btn2.UseVisualStyleBackColor = True
+        '
+        'subinc_chi_edu_mid_val_label2
+        '
+        Me.subinc_chi_edu_mid_val_label2.AutoSize = True
+        Me.subinc_chi_edu_mid_val_label2.Location = New System.Drawing.Point(290, 3)
+        Me.subinc_chi_edu_mid_val_label2.Name = "subinc_chi_edu_mid_val_label2"
+        Me.subinc_chi_edu_mid_val_label2.Size = New System.Drawing.Size(100, 12)
+        Me.subinc_chi_edu_mid_val_label2.TabIndex = 11
+        Me.subinc_chi_edu_mid_val_label2.Text = "中学校"
+        '
+        'subinc_chi_edu_ele_val_det_btn2
+        '
+        Me.subinc_chi_edu_ele_val_det_btn2.Location = New System.Drawing.Point(240, 18)
+        Me.subinc_chi_edu_ele_val_det_btn2.Name = "subinc_chi_edu_ele_val_det_btn2"
+        Me.subinc_chi_edu_ele_val_det_btn2.Size = New System.Drawing.Size(40, 21)
+        Me.subinc_chi_edu_ele_val_det_btn2.TabIndex = 12
+        Me.subinc_chi_edu_ele_val_det_btn2.Text = "詳細"
+        Me.subinc_chi_edu_ele_val_det_btn2.UseVisualStyleBackColor = True
+        '
+        'subinc_chi_edu_ele_val_label2
+        '
+        Me.subinc_chi_edu_ele_val_label2.AutoSize = True
+        Me.subinc_chi_edu_ele_val_label2.Location = New System.Drawing.Point(180, 3)
+        Me.subinc_chi_edu_ele_val_label2.Name = "subinc_chi_edu_ele_val_label2"
+        Me.subinc_chi_edu_ele_val_label2.Size = New System.Drawing.Size(100, 12)
+        Me.subinc_chi_edu_ele_val_label2.TabIndex = 13
+        Me.subinc_chi_edu_ele_val_label2.Text = "小学校"
+        '
+        'subinc_chi_edu_kind_val_det_btn2
+        '
+        Me.subinc_chi_edu_kind_val_det_btn2.Location = New System.Drawing.Point(130, 18)
+        Me.subinc_chi_edu_kind_val_det_btn2.Name = "subinc_chi_edu_kind_val_det_btn2"
+        Me.subinc_chi_edu_kind_val_det_btn2.Size = New System.Drawing.Size(40, 21)
+        Me.subinc_chi_edu_kind_val_det_btn2.TabIndex = 14
+        Me.subinc_chi_edu_kind_val_det_btn2.Text = "詳細"
+        Me.subinc_chi_edu_kind_val_det_btn2.UseVisualStyleBackColor = True
+        '
+        'subinc_chi_edu_kind_val_label2
+        '
+        Me.subinc_chi_edu_kind_val_label2.AutoSize = True
+        Me.subinc_chi_edu_kind_val_label2.Location = New System.Drawing.Point(70, 3)
+        Me.subinc_chi_edu_kind_val_label2.Name = "subinc_chi_edu_kind_val_label2"
+        Me.subinc_chi_edu_kind_val_label2.Size = New System.Drawing.Size(100, 12)
+        Me.subinc_chi_edu_kind_val_label2.TabIndex = 15
+        Me.subinc_chi_edu_kind_val_label2.Text = "幼稚園"
+        '
+        'subinc_chi_edu_school_val_label2
+        '
+        Me.subinc_chi_edu_school_val_label2.AutoSize = True
+        Me.subinc_chi_edu_school_val_label2.Location = New System.Drawing.Point(5, 24)
+        Me.subinc_chi_edu_school_val_label2.Name = "subinc_chi_edu_school_val_label2"
+        Me.subinc_chi_edu_school_val_label2.Size = New System.Drawing.Size(60, 12)
+        Me.subinc_chi_edu_school_val_label2.TabIndex = 16
+        Me.subinc_chi_edu_school_val_label2.Text = "教育費"
+        '
+        'subinc_chi_edu_school_test_val_btn2
+        '
+        Me.subinc_chi_edu_school_test_val_btn2.Location = New System.Drawing.Point(620, 17)
+        Me.subinc_chi_edu_school_test_val_btn2.Name = "subinc_chi_edu_school_test_val_btn2"
+        Me.subinc_chi_edu_school_test_val_btn2.Size = New System.Drawing.Size(100, 23)
+        Me.subinc_chi_edu_school_test_val_btn2.TabIndex = 17
+        Me.subinc_chi_edu_school_test_val_btn2.Text = "教育費参考資料"
+        Me.subinc_chi_edu_school_test_val_btn2.UseVisualStyleBackColor = True
+        '
+        'subinc_chi_edu_school_type_panel2
+        '
+        Me.subinc_chi_edu_school_type_panel2.Controls.Add(Me.subinc_chi_edu_area_mno2)
+        Me.subinc_chi_edu_school_type_panel2.Controls.Add(Me.subinc_chi_edu_area_label2)
+        Me.subinc_chi_edu_school_type_panel2.Controls.Add(Me.subinc_chi_edu_study_mno2)
+        Me.subinc_chi_edu_school_type_panel2.Controls.Add(Me.subinc_chi_edu_colleges_label2)
+        Me.subinc_chi_edu_school_type_panel2.Controls.Add(Me.subinc_chi_edu_college_mno2)
+        Me.subinc_chi_edu_school_type_panel2.Controls.Add(Me.subinc_chi_edu_high_school_mno2)
+        Me.subinc_chi_edu_school_type_panel2.Controls.Add(Me.subinc_chi_edu_mid_school_mno2)
+        Me.subinc_chi_edu_school_type_panel2.Controls.Add(Me.subinc_chi_edu_ele_school_mno2)
+        Me.subinc_chi_edu_school_type_panel2.Controls.Add(Me.subinc_chi_edu_kind_school_mno2)
+        Me.subinc_chi_edu_school_type_panel2.Controls.Add(Me.subinc_chi_edu_school_type_label2)
+        Me.subinc_chi_edu_school_type_panel2.Controls.Add(Me.subinc_chi_edu_college_label2)
+        Me.subinc_chi_edu_school_type_panel2.Controls.Add(Me.subinc_chi_edu_high_school_label2)
+        Me.subinc_chi_edu_school_type_panel2.Controls.Add(Me.subinc_chi_edu_mid_school_label2)
+        Me.subinc_chi_edu_school_type_panel2.Controls.Add(Me.subinc_chi_edu_ele_school_label2)
+        Me.subinc_chi_edu_school_type_panel2.Controls.Add(Me.subinc_chi_edu_kind_school_label2)
+        Me.subinc_chi_edu_school_type_panel2.Location = New System.Drawing.Point(3, 26)
+        Me.subinc_chi_edu_school_type_panel2.Name = "subinc_chi_edu_school_type_panel2"
+        Me.subinc_chi_edu_school_type_panel2.Size = New System.Drawing.Size(941, 46)
+        Me.subinc_chi_edu_school_type_panel2.TabIndex = 10
+        '
+        'subinc_chi_edu_area_mno2
+        '
+        Me.subinc_chi_edu_area_mno2.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl4_2BindingSource, "area_mno", True))
+        Me.subinc_chi_edu_area_mno2.DataSource = Me.Areamst14BindingSource
+        Me.subinc_chi_edu_area_mno2.DisplayMember = "area_name"
+        Me.subinc_chi_edu_area_mno2.FormattingEnabled = True
+        Me.subinc_chi_edu_area_mno2.Location = New System.Drawing.Point(730, 19)
+        Me.subinc_chi_edu_area_mno2.Name = "subinc_chi_edu_area_mno2"
+        Me.subinc_chi_edu_area_mno2.Size = New System.Drawing.Size(100, 20)
+        Me.subinc_chi_edu_area_mno2.TabIndex = 0
+        Me.subinc_chi_edu_area_mno2.ValueMember = "area_name"
+        '
+        'subinc_chi_edu_area_label2
+        '
+        Me.subinc_chi_edu_area_label2.AutoSize = True
+        Me.subinc_chi_edu_area_label2.Location = New System.Drawing.Point(730, 3)
+        Me.subinc_chi_edu_area_label2.Name = "subinc_chi_edu_area_label2"
+        Me.subinc_chi_edu_area_label2.Size = New System.Drawing.Size(100, 12)
+        Me.subinc_chi_edu_area_label2.TabIndex = 1
+        Me.subinc_chi_edu_area_label2.Text = "住まい"
+        '
+        'subinc_chi_edu_study_mno2
+        '
+        Me.subinc_chi_edu_study_mno2.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl4_2BindingSource, "study_mno", True))
+        Me.subinc_chi_edu_study_mno2.DataSource = Me.Studymst14BindingSource
+        Me.subinc_chi_edu_study_mno2.DisplayMember = "study_name"
+        Me.subinc_chi_edu_study_mno2.FormattingEnabled = True
+        Me.subinc_chi_edu_study_mno2.Location = New System.Drawing.Point(620, 19)
+        Me.subinc_chi_edu_study_mno2.Name = "subinc_chi_edu_study_mno2"
+        Me.subinc_chi_edu_study_mno2.Size = New System.Drawing.Size(100, 20)
+        Me.subinc_chi_edu_study_mno2.TabIndex = 2
+        Me.subinc_chi_edu_study_mno2.ValueMember = "study_name"
+        '
+        'subinc_chi_edu_colleges_label2
+        '
+        Me.subinc_chi_edu_colleges_label2.AutoSize = True
+        Me.subinc_chi_edu_colleges_label2.Location = New System.Drawing.Point(620, 3)
+        Me.subinc_chi_edu_colleges_label2.Name = "subinc_chi_edu_colleges_label2"
+        Me.subinc_chi_edu_colleges_label2.Size = New System.Drawing.Size(100, 12)
+        Me.subinc_chi_edu_colleges_label2.TabIndex = 3
+        Me.subinc_chi_edu_colleges_label2.Text = "学部"
+        '
+        'subinc_chi_edu_college_mno2
+        '
+        Me.subinc_chi_edu_college_mno2.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl4_2BindingSource, "collenge_mno", True))
+        Me.subinc_chi_edu_college_mno2.DataSource = Me.Collengemst14BindingSource
+        Me.subinc_chi_edu_college_mno2.DisplayMember = "collenge_name"
+        Me.subinc_chi_edu_college_mno2.FormattingEnabled = True
+        Me.subinc_chi_edu_college_mno2.Location = New System.Drawing.Point(510, 19)
+        Me.subinc_chi_edu_college_mno2.Name = "subinc_chi_edu_college_mno2"
+        Me.subinc_chi_edu_college_mno2.Size = New System.Drawing.Size(100, 20)
+        Me.subinc_chi_edu_college_mno2.TabIndex = 4
+        Me.subinc_chi_edu_college_mno2.ValueMember = "collenge_name"
+        '
+        'subinc_chi_edu_high_school_mno2
+        '
+        Me.subinc_chi_edu_high_school_mno2.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl4_2BindingSource, "high_school_mno", True))
+        Me.subinc_chi_edu_high_school_mno2.DataSource = Me.Schoolmstsi1BindingSource
+        Me.subinc_chi_edu_high_school_mno2.DisplayMember = "school_name"
+        Me.subinc_chi_edu_high_school_mno2.FormattingEnabled = True
+        Me.subinc_chi_edu_high_school_mno2.Location = New System.Drawing.Point(400, 19)
+        Me.subinc_chi_edu_high_school_mno2.Name = "subinc_chi_edu_high_school_mno2"
+        Me.subinc_chi_edu_high_school_mno2.Size = New System.Drawing.Size(100, 20)
+        Me.subinc_chi_edu_high_school_mno2.TabIndex = 5
+        Me.subinc_chi_edu_high_school_mno2.ValueMember = "school_name"
+        '
+        'subinc_chi_edu_mid_school_mno2
+        '
+        Me.subinc_chi_edu_mid_school_mno2.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl4_2BindingSource, "mid_school_mno", True))
+        Me.subinc_chi_edu_mid_school_mno2.DataSource = Me.Schoolmstsi11BindingSource
+        Me.subinc_chi_edu_mid_school_mno2.DisplayMember = "school_name"
+        Me.subinc_chi_edu_mid_school_mno2.FormattingEnabled = True
+        Me.subinc_chi_edu_mid_school_mno2.Location = New System.Drawing.Point(290, 19)
+        Me.subinc_chi_edu_mid_school_mno2.Name = "subinc_chi_edu_mid_school_mno2"
+        Me.subinc_chi_edu_mid_school_mno2.Size = New System.Drawing.Size(100, 20)
+        Me.subinc_chi_edu_mid_school_mno2.TabIndex = 6
+        Me.subinc_chi_edu_mid_school_mno2.ValueMember = "school_name"
+        '
+        'subinc_chi_edu_ele_school_mno2
+        '
+        Me.subinc_chi_edu_ele_school_mno2.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl4_2BindingSource, "ele_school_mno", True))
+        Me.subinc_chi_edu_ele_school_mno2.DataSource = Me.Schoolmstsi12BindingSource
+        Me.subinc_chi_edu_ele_school_mno2.DisplayMember = "school_name"
+        Me.subinc_chi_edu_ele_school_mno2.FormattingEnabled = True
+        Me.subinc_chi_edu_ele_school_mno2.Location = New System.Drawing.Point(180, 19)
+        Me.subinc_chi_edu_ele_school_mno2.Name = "subinc_chi_edu_ele_school_mno2"
+        Me.subinc_chi_edu_ele_school_mno2.Size = New System.Drawing.Size(100, 20)
+        Me.subinc_chi_edu_ele_school_mno2.TabIndex = 7
+        Me.subinc_chi_edu_ele_school_mno2.ValueMember = "school_name"
+        '
+        'subinc_chi_edu_kind_school_mno2
+        '
+        Me.subinc_chi_edu_kind_school_mno2.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl4_2BindingSource, "kind_school_mno", True))
+        Me.subinc_chi_edu_kind_school_mno2.DataSource = Me.Schoolmstsi13BindingSource
+        Me.subinc_chi_edu_kind_school_mno2.DisplayMember = "school_name"
+        Me.subinc_chi_edu_kind_school_mno2.FormattingEnabled = True
+        Me.subinc_chi_edu_kind_school_mno2.Location = New System.Drawing.Point(70, 19)
+        Me.subinc_chi_edu_kind_school_mno2.Name = "subinc_chi_edu_kind_school_mno2"
+        Me.subinc_chi_edu_kind_school_mno2.Size = New System.Drawing.Size(100, 20)
+        Me.subinc_chi_edu_kind_school_mno2.TabIndex = 8
+        Me.subinc_chi_edu_kind_school_mno2.ValueMember = "school_name"
+        '
+        'subinc_chi_edu_school_type_label2
+        '
+        Me.subinc_chi_edu_school_type_label2.AutoSize = True
+        Me.subinc_chi_edu_school_type_label2.Location = New System.Drawing.Point(5, 24)
+        Me.subinc_chi_edu_school_type_label2.Name = "subinc_chi_edu_school_type_label2"
+        Me.subinc_chi_edu_school_type_label2.Size = New System.Drawing.Size(60, 12)
+        Me.subinc_chi_edu_school_type_label2.TabIndex = 9
+        Me.subinc_chi_edu_school_type_label2.Text = "学校種別"
+        '
+        'subinc_chi_edu_college_label2
+        '
+        Me.subinc_chi_edu_college_label2.AutoSize = True
+        Me.subinc_chi_edu_college_label2.Location = New System.Drawing.Point(510, 3)
+        Me.subinc_chi_edu_college_label2.Name = "subinc_chi_edu_college_label2"
+        Me.subinc_chi_edu_college_label2.Size = New System.Drawing.Size(100, 12)
+        Me.subinc_chi_edu_college_label2.TabIndex = 10
+        Me.subinc_chi_edu_college_label2.Text = "大学"
+        '
+        'subinc_chi_edu_high_school_label2
+        '
+        Me.subinc_chi_edu_high_school_label2.AutoSize = True
+        Me.subinc_chi_edu_high_school_label2.Location = New System.Drawing.Point(400, 3)
+        Me.subinc_chi_edu_high_school_label2.Name = "subinc_chi_edu_high_school_label2"
+        Me.subinc_chi_edu_high_school_label2.Size = New System.Drawing.Size(100, 12)
+        Me.subinc_chi_edu_high_school_label2.TabIndex = 11
+        Me.subinc_chi_edu_high_school_label2.Text = "高校"
+        '
+        'subinc_chi_edu_mid_school_label2
+        '
+        Me.subinc_chi_edu_mid_school_label2.AutoSize = True
+        Me.subinc_chi_edu_mid_school_label2.Location = New System.Drawing.Point(290, 3)
+        Me.subinc_chi_edu_mid_school_label2.Name = "subinc_chi_edu_mid_school_label2"
+        Me.subinc_chi_edu_mid_school_label2.Size = New System.Drawing.Size(100, 12)
+        Me.subinc_chi_edu_mid_school_label2.TabIndex = 12
+        Me.subinc_chi_edu_mid_school_label2.Text = "中学校"
+        '
+        'subinc_chi_edu_ele_school_label2
+        '
+        Me.subinc_chi_edu_ele_school_label2.AutoSize = True
+        Me.subinc_chi_edu_ele_school_label2.Location = New System.Drawing.Point(180, 3)
+        Me.subinc_chi_edu_ele_school_label2.Name = "subinc_chi_edu_ele_school_label2"
+        Me.subinc_chi_edu_ele_school_label2.Size = New System.Drawing.Size(100, 12)
+        Me.subinc_chi_edu_ele_school_label2.TabIndex = 13
+        Me.subinc_chi_edu_ele_school_label2.Text = "小学校"
+        '
+        'subinc_chi_edu_kind_school_label2
+        '
+        Me.subinc_chi_edu_kind_school_label2.AutoSize = True
+        Me.subinc_chi_edu_kind_school_label2.Location = New System.Drawing.Point(70, 3)
+        Me.subinc_chi_edu_kind_school_label2.Name = "subinc_chi_edu_kind_school_label2"
+        Me.subinc_chi_edu_kind_school_label2.Size = New System.Drawing.Size(100, 12)
+        Me.subinc_chi_edu_kind_school_label2.TabIndex = 14
+        Me.subinc_chi_edu_kind_school_label2.Text = "幼稚園"
+        '
+        'subinc_chi_edu_all_val_panel2
+        '
+        Me.subinc_chi_edu_all_val_panel2.Controls.Add(Me.subinc_chi_edu_all_val_label2)
+        Me.subinc_chi_edu_all_val_panel2.Controls.Add(Me.subinc_chi_edu_all_upval_label2)
+        Me.subinc_chi_edu_all_val_panel2.Controls.Add(Me.subinc_chi_edu_all_vals_label2)
+        Me.subinc_chi_edu_all_val_panel2.Location = New System.Drawing.Point(851, 74)
+        Me.subinc_chi_edu_all_val_panel2.Name = "subinc_chi_edu_all_val_panel2"
+        Me.subinc_chi_edu_all_val_panel2.Size = New System.Drawing.Size(91, 46)
+        Me.subinc_chi_edu_all_val_panel2.TabIndex = 11
+        '
+        'subinc_chi_edu_all_val_label2
+        '
+        Me.subinc_chi_edu_all_val_label2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_2BindingSource, "all_val", True))
+        Me.subinc_chi_edu_all_val_label2.Location = New System.Drawing.Point(3, 17)
+        Me.subinc_chi_edu_all_val_label2.Name = "subinc_chi_edu_all_val_label2"
+        Me.subinc_chi_edu_all_val_label2.Size = New System.Drawing.Size(80, 12)
+        Me.subinc_chi_edu_all_val_label2.TabIndex = 0
+        '
+        'subinc_chi_edu_all_upval_label2
+        '
+        Me.subinc_chi_edu_all_upval_label2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_2BindingSource, "upall_val", True))
+        Me.subinc_chi_edu_all_upval_label2.Location = New System.Drawing.Point(3, 30)
+        Me.subinc_chi_edu_all_upval_label2.Name = "subinc_chi_edu_all_upval_label2"
+        Me.subinc_chi_edu_all_upval_label2.Size = New System.Drawing.Size(80, 12)
+        Me.subinc_chi_edu_all_upval_label2.TabIndex = 1
+        '
+        'subinc_chi_edu_all_vals_label2
+        '
+        Me.subinc_chi_edu_all_vals_label2.AutoSize = True
+        Me.subinc_chi_edu_all_vals_label2.Location = New System.Drawing.Point(3, 3)
+        Me.subinc_chi_edu_all_vals_label2.Name = "subinc_chi_edu_all_vals_label2"
+        Me.subinc_chi_edu_all_vals_label2.Size = New System.Drawing.Size(60, 12)
+        Me.subinc_chi_edu_all_vals_label2.TabIndex = 2
+        Me.subinc_chi_edu_all_vals_label2.Text = "合計金額"
+        '
+        'subinc_chi_edu3
+        '
+        Me.subinc_chi_edu3.Controls.Add(Me.subinc_chi_edu_grade_label3)
+        Me.subinc_chi_edu3.Controls.Add(Me.subinc_chi_edu_year_label3)
+        Me.subinc_chi_edu3.Controls.Add(Me.subinc_chi_edu_year_text3)
+        Me.subinc_chi_edu3.Controls.Add(Me.subinc_chi_edu_status_label3)
+        Me.subinc_chi_edu3.Controls.Add(Me.subinc_chi_edu_status_combo3)
+        Me.subinc_chi_edu3.Controls.Add(Me.subinc_chi_edu_fs_age_label3)
+        Me.subinc_chi_edu3.Controls.Add(Me.subinc_chi_edu_age_label3)
+        Me.subinc_chi_edu3.Controls.Add(Me.subinc_chi_edu_fsno_label3)
+        Me.subinc_chi_edu3.Controls.Add(Me.subinc_chi_edu_fsno_text3)
+        Me.subinc_chi_edu3.Controls.Add(Me.subinc_chi_edu_school_val_panel3)
+        Me.subinc_chi_edu3.Controls.Add(Me.subinc_chi_edu_school_type_panel3)
+        Me.subinc_chi_edu3.Controls.Add(Me.subinc_chi_edu_all_val_panel3)
+        Me.subinc_chi_edu3.Dock = System.Windows.Forms.DockStyle.Top
+        Me.subinc_chi_edu3.Location = New System.Drawing.Point(6, 294)
+        Me.subinc_chi_edu3.Name = "subinc_chi_edu3"
+        Me.subinc_chi_edu3.Size = New System.Drawing.Size(951, 124)
+        Me.subinc_chi_edu3.TabIndex = 4
+        '
+        'subinc_chi_edu_grade_label3
+        '
+        Me.subinc_chi_edu_grade_label3.AutoSize = True
+        Me.subinc_chi_edu_grade_label3.Location = New System.Drawing.Point(413, 8)
+        Me.subinc_chi_edu_grade_label3.Name = "subinc_chi_edu_grade_label3"
+        Me.subinc_chi_edu_grade_label3.Size = New System.Drawing.Size(30, 12)
+        Me.subinc_chi_edu_grade_label3.TabIndex = 0
+        Me.subinc_chi_edu_grade_label3.Text = "年生"
+        '
+        'subinc_chi_edu_year_label3
+        '
+        Me.subinc_chi_edu_year_label3.AutoSize = True
+        Me.subinc_chi_edu_year_label3.Location = New System.Drawing.Point(351, 8)
+        Me.subinc_chi_edu_year_label3.Name = "subinc_chi_edu_year_label3"
+        Me.subinc_chi_edu_year_label3.Size = New System.Drawing.Size(30, 12)
+        Me.subinc_chi_edu_year_label3.TabIndex = 1
+        Me.subinc_chi_edu_year_label3.Text = "学年"
+        '
+        'subinc_chi_edu_year_text3
+        '
+        Me.subinc_chi_edu_year_text3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_3BindingSource, "sch_status_grade", True))
+        Me.subinc_chi_edu_year_text3.Location = New System.Drawing.Point(387, 8)
+        Me.subinc_chi_edu_year_text3.Name = "subinc_chi_edu_year_text3"
+        Me.subinc_chi_edu_year_text3.Size = New System.Drawing.Size(20, 12)
+        Me.subinc_chi_edu_year_text3.TabIndex = 2
+        '
+        'subinc_chi_edu_status_label3
+        '
+        Me.subinc_chi_edu_status_label3.AutoSize = True
+        Me.subinc_chi_edu_status_label3.Location = New System.Drawing.Point(229, 8)
+        Me.subinc_chi_edu_status_label3.Name = "subinc_chi_edu_status_label3"
+        Me.subinc_chi_edu_status_label3.Size = New System.Drawing.Size(50, 12)
+        Me.subinc_chi_edu_status_label3.TabIndex = 3
+        Me.subinc_chi_edu_status_label3.Text = "就学状況"
+        '
+        'subinc_chi_edu_status_combo3
+        '
+        Me.subinc_chi_edu_status_combo3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_3BindingSource, "sch_status_mno", True))
+        Me.subinc_chi_edu_status_combo3.Location = New System.Drawing.Point(285, 8)
+        Me.subinc_chi_edu_status_combo3.Name = "subinc_chi_edu_status_combo3"
+        Me.subinc_chi_edu_status_combo3.Size = New System.Drawing.Size(60, 12)
+        Me.subinc_chi_edu_status_combo3.TabIndex = 4
+        '
+        'subinc_chi_edu_fs_age_label3
+        '
+        Me.subinc_chi_edu_fs_age_label3.AutoSize = True
+        Me.subinc_chi_edu_fs_age_label3.Location = New System.Drawing.Point(183, 8)
+        Me.subinc_chi_edu_fs_age_label3.Name = "subinc_chi_edu_fs_age_label3"
+        Me.subinc_chi_edu_fs_age_label3.Size = New System.Drawing.Size(40, 12)
+        Me.subinc_chi_edu_fs_age_label3.TabIndex = 5
+        '
+        'subinc_chi_edu_age_label3
+        '
+        Me.subinc_chi_edu_age_label3.AutoSize = True
+        Me.subinc_chi_edu_age_label3.Location = New System.Drawing.Point(147, 8)
+        Me.subinc_chi_edu_age_label3.Name = "subinc_chi_edu_age_label3"
+        Me.subinc_chi_edu_age_label3.Size = New System.Drawing.Size(30, 12)
+        Me.subinc_chi_edu_age_label3.TabIndex = 6
+        Me.subinc_chi_edu_age_label3.Text = "年齢"
+        '
+        'subinc_chi_edu_fsno_label3
+        '
+        Me.subinc_chi_edu_fsno_label3.AutoSize = True
+        Me.subinc_chi_edu_fsno_label3.Location = New System.Drawing.Point(5, 8)
+        Me.subinc_chi_edu_fsno_label3.Name = "subinc_chi_edu_fsno_label3"
+        Me.subinc_chi_edu_fsno_label3.Size = New System.Drawing.Size(40, 12)
+        Me.subinc_chi_edu_fsno_label3.TabIndex = 7
+        Me.subinc_chi_edu_fsno_label3.Text = "お子様"
+        '
+        'subinc_chi_edu_fsno_text3
+        '
+        Me.subinc_chi_edu_fsno_text3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_3BindingSource, "child_edu_fs_no", True))
+        Me.subinc_chi_edu_fsno_text3.Location = New System.Drawing.Point(51, 8)
+        Me.subinc_chi_edu_fsno_text3.Name = "subinc_chi_edu_fsno_text3"
+        Me.subinc_chi_edu_fsno_text3.Size = New System.Drawing.Size(90, 12)
+        Me.subinc_chi_edu_fsno_text3.TabIndex = 8
+        '
+        'subinc_chi_edu_school_val_panel3
+        '
+        Me.subinc_chi_edu_school_val_panel3.Controls.Add(Me.subinc_chi_edu_ele_school_val3)
+        Me.subinc_chi_edu_school_val_panel3.Controls.Add(Me.subinc_chi_edu_mid_school_val3)
+        Me.subinc_chi_edu_school_val_panel3.Controls.Add(Me.subinc_chi_edu_high_school_val3)
+        Me.subinc_chi_edu_school_val_panel3.Controls.Add(Me.subinc_chi_edu_college_school_val3)
+        Me.subinc_chi_edu_school_val_panel3.Controls.Add(Me.subinc_chi_edu_kind_school_val3)
+        Me.subinc_chi_edu_school_val_panel3.Controls.Add(Me.subinc_chi_edu_colleges_val_label3)
+        Me.subinc_chi_edu_school_val_panel3.Controls.Add(Me.subinc_chi_edu_college_val_det_btn3)
+        Me.subinc_chi_edu_school_val_panel3.Controls.Add(Me.subinc_chi_edu_college_val_label3)
+        Me.subinc_chi_edu_school_val_panel3.Controls.Add(Me.subinc_chi_edu_high_val_det_btn3)
+        Me.subinc_chi_edu_school_val_panel3.Controls.Add(Me.subinc_chi_edu_high_val_label3)
+        Me.subinc_chi_edu_school_val_panel3.Controls.Add(Me.subinc_chi_edu_mid_val_det_btn3)
+        Me.subinc_chi_edu_school_val_panel3.Controls.Add(Me.subinc_chi_edu_mid_val_label3)
+        Me.subinc_chi_edu_school_val_panel3.Controls.Add(Me.subinc_chi_edu_ele_val_det_btn3)
+        Me.subinc_chi_edu_school_val_panel3.Controls.Add(Me.subinc_chi_edu_ele_val_label3)
+        Me.subinc_chi_edu_school_val_panel3.Controls.Add(Me.subinc_chi_edu_kind_val_det_btn3)
+        Me.subinc_chi_edu_school_val_panel3.Controls.Add(Me.subinc_chi_edu_kind_val_label3)
+        Me.subinc_chi_edu_school_val_panel3.Controls.Add(Me.subinc_chi_edu_school_val_label3)
+        Me.subinc_chi_edu_school_val_panel3.Controls.Add(Me.subinc_chi_edu_school_test_val_btn3)
+        Me.subinc_chi_edu_school_val_panel3.Location = New System.Drawing.Point(3, 74)
+        Me.subinc_chi_edu_school_val_panel3.Name = "subinc_chi_edu_school_val_panel3"
+        Me.subinc_chi_edu_school_val_panel3.Size = New System.Drawing.Size(845, 46)
+        Me.subinc_chi_edu_school_val_panel3.TabIndex = 9
+        '
+        'subinc_chi_edu_ele_school_val3
+        '
+        Me.subinc_chi_edu_ele_school_val3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_3BindingSource, "ele_school_val", True))
+        Me.subinc_chi_edu_ele_school_val3.Location = New System.Drawing.Point(180, 19)
+        Me.subinc_chi_edu_ele_school_val3.Name = "subinc_chi_edu_ele_school_val3"
+        Me.subinc_chi_edu_ele_school_val3.Size = New System.Drawing.Size(58, 19)
+        Me.subinc_chi_edu_ele_school_val3.TabIndex = 0
+        '
+        'subinc_chi_edu_mid_school_val3
+        '
+        Me.subinc_chi_edu_mid_school_val3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_3BindingSource, "mid_school_val", True))
+        Me.subinc_chi_edu_mid_school_val3.Location = New System.Drawing.Point(290, 19)
+        Me.subinc_chi_edu_mid_school_val3.Name = "subinc_chi_edu_mid_school_val3"
+        Me.subinc_chi_edu_mid_school_val3.Size = New System.Drawing.Size(58, 19)
+        Me.subinc_chi_edu_mid_school_val3.TabIndex = 1
+        '
+        'subinc_chi_edu_high_school_val3
+        '
+        Me.subinc_chi_edu_high_school_val3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_3BindingSource, "high_school_val", True))
+        Me.subinc_chi_edu_high_school_val3.Location = New System.Drawing.Point(400, 19)
+        Me.subinc_chi_edu_high_school_val3.Name = "subinc_chi_edu_high_school_val3"
+        Me.subinc_chi_edu_high_school_val3.Size = New System.Drawing.Size(58, 19)
+        Me.subinc_chi_edu_high_school_val3.TabIndex = 2
+        '
+        'subinc_chi_edu_college_school_val3
+        '
+        Me.subinc_chi_edu_college_school_val3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_3BindingSource, "univ_school_val", True))
+        Me.subinc_chi_edu_college_school_val3.Location = New System.Drawing.Point(510, 19)
+        Me.subinc_chi_edu_college_school_val3.Name = "subinc_chi_edu_college_school_val3"
+        Me.subinc_chi_edu_college_school_val3.Size = New System.Drawing.Size(58, 19)
+        Me.subinc_chi_edu_college_school_val3.TabIndex = 3
+        '
+        'subinc_chi_edu_kind_school_val3
+        '
+        Me.subinc_chi_edu_kind_school_val3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_3BindingSource, "kind_school_val", True))
+        Me.subinc_chi_edu_kind_school_val3.Location = New System.Drawing.Point(70, 19)
+        Me.subinc_chi_edu_kind_school_val3.Name = "subinc_chi_edu_kind_school_val3"
+        Me.subinc_chi_edu_kind_school_val3.Size = New System.Drawing.Size(58, 19)
+        Me.subinc_chi_edu_kind_school_val3.TabIndex = 4
+        '
+        'subinc_chi_edu_colleges_val_label3
+        '
+        Me.subinc_chi_edu_colleges_val_label3.AutoSize = True
+        Me.subinc_chi_edu_colleges_val_label3.Location = New System.Drawing.Point(620, 3)
+        Me.subinc_chi_edu_colleges_val_label3.Name = "subinc_chi_edu_colleges_val_label3"
+        Me.subinc_chi_edu_colleges_val_label3.Size = New System.Drawing.Size(100, 12)
+        Me.subinc_chi_edu_colleges_val_label3.TabIndex = 5
+        Me.subinc_chi_edu_colleges_val_label3.Text = "大学等"
+        '
+        'subinc_chi_edu_college_val_det_btn3
+        '
+        Me.subinc_chi_edu_college_val_det_btn3.Location = New System.Drawing.Point(570, 18)
+        Me.subinc_chi_edu_college_val_det_btn3.Name = "subinc_chi_edu_college_val_det_btn3"
+        Me.subinc_chi_edu_college_val_det_btn3.Size = New System.Drawing.Size(40, 21)
+        Me.subinc_chi_edu_college_val_det_btn3.TabIndex = 6
+        Me.subinc_chi_edu_college_val_det_btn3.Text = "詳細"
+        Me.subinc_chi_edu_college_val_det_btn3.UseVisualStyleBackColor = True
+        '
+        'subinc_chi_edu_college_val_label3
+        '
+        Me.subinc_chi_edu_college_val_label3.AutoSize = True
+        Me.subinc_chi_edu_college_val_label3.Location = New System.Drawing.Point(510, 3)
+        Me.subinc_chi_edu_college_val_label3.Name = "subinc_chi_edu_college_val_label3"
+        Me.subinc_chi_edu_college_val_label3.Size = New System.Drawing.Size(100, 12)
+        Me.subinc_chi_edu_college_val_label3.TabIndex = 7
+        Me.subinc_chi_edu_college_val_label3.Text = "大学"
+        '
+        'subinc_chi_edu_high_val_det_btn3
+        '
+        Me.subinc_chi_edu_high_val_det_btn3.Location = New System.Drawing.Point(460, 18)
+        Me.subinc_chi_edu_high_val_det_btn3.Name = "subinc_chi_edu_high_val_det_btn3"
+        Me.subinc_chi_edu_high_val_det_btn3.Size = New System.Drawing.Size(40, 21)
+        Me.subinc_chi_edu_high_val_det_btn3.TabIndex = 8
+        Me.subinc_chi_edu_high_val_det_btn3.Text = "詳細"
+        Me.subinc_chi_edu_high_val_det_btn3.UseVisualStyleBackColor = True
+        '
+        'subinc_chi_edu_high_val_label3
+        '
+        Me.subinc_chi_edu_high_val_label3.AutoSize = True
+        Me.subinc_chi_edu_high_val_label3.Location = New System.Drawing.Point(400, 3)
+        Me.subinc_chi_edu_high_val_label3.Name = "subinc_chi_edu_high_val_label3"
+        Me.subinc_chi_edu_high_val_label3.Size = New System.Drawing.Size(100, 12)
+        Me.subinc_chi_edu_high_val_label3.TabIndex = 9
+        Me.subinc_chi_edu_high_val_label3.Text = "高校"
+        '
+        'subinc_chi_edu_mid_val_det_btn3
+        '
+        Me.subinc_chi_edu_mid_val_det_btn3.Location = New System.Drawing.Point(350, 18)
+        Me.subinc_chi_edu_mid_val_det_btn3.Name = "subinc_chi_edu_mid_val_det_btn3"
+        Me.subinc_chi_edu_mid_val_det_btn3.Size = New System.Drawing.Size(40, 21)
+        Me.subinc_chi_edu_mid_val_det_btn3.TabIndex = 10
+        Me.subinc_chi_edu_mid_val_det_btn3.Text = "詳細"
+        Me.subinc_chi_edu_mid_val_det_btn3.UseVisualStyleBackColor = True
+        '
+        'subinc_chi_edu_mid_val_label3
+        '
+        Me.subinc_chi_edu_mid_val_label3.AutoSize = True
+        Me.subinc_chi_edu_mid_val_label3.Location = New System.Drawing.Point(290, 3)
+        Me.subinc_chi_edu_mid_val_label3.Name = "subinc_chi_edu_mid_val_label3"
+        Me.subinc_chi_edu_mid_val_label3.Size = New System.Drawing.Size(100, 12)
+        Me.subinc_chi_edu_mid_val_label3.TabIndex = 11
+        Me.subinc_chi_edu_mid_val_label3.Text = "中学校"
+        '
+        'subinc_chi_edu_ele_val_det_btn3
+        '
+        Me.subinc_chi_edu_ele_val_det_btn3.Location = New System.Drawing.Point(240, 18)
+        Me.subinc_chi_edu_ele_val_det_btn3.Name = "subinc_chi_edu_ele_val_det_btn3"
+        Me.subinc_chi_edu_ele_val_det_btn3.Size = New System.Drawing.Size(40, 21)
+        Me.subinc_chi_edu_ele_val_det_btn3.TabIndex = 12
+        Me.subinc_chi_edu_ele_val_det_btn3.Text = "詳細"
+        Me.subinc_chi_edu_ele_val_det_btn3.UseVisualStyleBackColor = True
+        '
+        'subinc_chi_edu_ele_val_label3
+        '
+        Me.subinc_chi_edu_ele_val_label3.AutoSize = True
+        Me.subinc_chi_edu_ele_val_label3.Location = New System.Drawing.Point(180, 3)
+        Me.subinc_chi_edu_ele_val_label3.Name = "subinc_chi_edu_ele_val_label3"
+        Me.subinc_chi_edu_ele_val_label3.Size = New System.Drawing.Size(100, 12)
+        Me.subinc_chi_edu_ele_val_label3.TabIndex = 13
+        Me.subinc_chi_edu_ele_val_label3.Text = "小学校"
+        '
+        'subinc_chi_edu_kind_val_det_btn3
+        '
+        Me.subinc_chi_edu_kind_val_det_btn3.Location = New System.Drawing.Point(130, 18)
+        Me.subinc_chi_edu_kind_val_det_btn3.Name = "subinc_chi_edu_kind_val_det_btn3"
+        Me.subinc_chi_edu_kind_val_det_btn3.Size = New System.Drawing.Size(40, 21)
+        Me.subinc_chi_edu_kind_val_det_btn3.TabIndex = 14
+        Me.subinc_chi_edu_kind_val_det_btn3.Text = "詳細"
+        Me.subinc_chi_edu_kind_val_det_btn3.UseVisualStyleBackColor = True
+        '
+        'subinc_chi_edu_kind_val_label3
+        '
+        Me.subinc_chi_edu_kind_val_label3.AutoSize = True
+        Me.subinc_chi_edu_kind_val_label3.Location = New System.Drawing.Point(70, 3)
+        Me.subinc_chi_edu_kind_val_label3.Name = "subinc_chi_edu_kind_val_label3"
+        Me.subinc_chi_edu_kind_val_label3.Size = New System.Drawing.Size(100, 12)
+        Me.subinc_chi_edu_kind_val_label3.TabIndex = 15
+        Me.subinc_chi_edu_kind_val_label3.Text = "幼稚園"
+        '
+        'subinc_chi_edu_school_val_label3
+        '
+        Me.subinc_chi_edu_school_val_label3.AutoSize = True
+        Me.subinc_chi_edu_school_val_label3.Location = New System.Drawing.Point(5, 24)
+        Me.subinc_chi_edu_school_val_label3.Name = "subinc_chi_edu_school_val_label3"
+        Me.subinc_chi_edu_school_val_label3.Size = New System.Drawing.Size(60, 12)
+        Me.subinc_chi_edu_school_val_label3.TabIndex = 16
+        Me.subinc_chi_edu_school_val_label3.Text = "教育費"
+        '
+        'subinc_chi_edu_school_test_val_btn3
+        '
+        Me.subinc_chi_edu_school_test_val_btn3.Location = New System.Drawing.Point(620, 17)
+        Me.subinc_chi_edu_school_test_val_btn3.Name = "subinc_chi_edu_school_test_val_btn3"
+        Me.subinc_chi_edu_school_test_val_btn3.Size = New System.Drawing.Size(100, 23)
+        Me.subinc_chi_edu_school_test_val_btn3.TabIndex = 17
+        Me.subinc_chi_edu_school_test_val_btn3.Text = "教育費参考資料"
+        Me.subinc_chi_edu_school_test_val_btn3.UseVisualStyleBackColor = True
+        '
+        'subinc_chi_edu_school_type_panel3
+        '
+        Me.subinc_chi_edu_school_type_panel3.Controls.Add(Me.subinc_chi_edu_area_mno3)
+        Me.subinc_chi_edu_school_type_panel3.Controls.Add(Me.subinc_chi_edu_area_label3)
+        Me.subinc_chi_edu_school_type_panel3.Controls.Add(Me.subinc_chi_edu_study_mno3)
+        Me.subinc_chi_edu_school_type_panel3.Controls.Add(Me.subinc_chi_edu_colleges_label3)
+        Me.subinc_chi_edu_school_type_panel3.Controls.Add(Me.subinc_chi_edu_college_mno3)
+        Me.subinc_chi_edu_school_type_panel3.Controls.Add(Me.subinc_chi_edu_high_school_mno3)
+        Me.subinc_chi_edu_school_type_panel3.Controls.Add(Me.subinc_chi_edu_mid_school_mno3)
+        Me.subinc_chi_edu_school_type_panel3.Controls.Add(Me.subinc_chi_edu_ele_school_mno3)
+        Me.subinc_chi_edu_school_type_panel3.Controls.Add(Me.subinc_chi_edu_kind_school_mno3)
+        Me.subinc_chi_edu_school_type_panel3.Controls.Add(Me.subinc_chi_edu_school_type_label3)
+        Me.subinc_chi_edu_school_type_panel3.Controls.Add(Me.subinc_chi_edu_college_label3)
+        Me.subinc_chi_edu_school_type_panel3.Controls.Add(Me.subinc_chi_edu_high_school_label3)
+        Me.subinc_chi_edu_school_type_panel3.Controls.Add(Me.subinc_chi_edu_mid_school_label3)
+        Me.subinc_chi_edu_school_type_panel3.Controls.Add(Me.subinc_chi_edu_ele_school_label3)
+        Me.subinc_chi_edu_school_type_panel3.Controls.Add(Me.subinc_chi_edu_kind_school_label3)
+        Me.subinc_chi_edu_school_type_panel3.Location = New System.Drawing.Point(3, 26)
+        Me.subinc_chi_edu_school_type_panel3.Name = "subinc_chi_edu_school_type_panel3"
+        Me.subinc_chi_edu_school_type_panel3.Size = New System.Drawing.Size(941, 46)
+        Me.subinc_chi_edu_school_type_panel3.TabIndex = 10
+        '
+        'subinc_chi_edu_area_mno3
+        '
+        Me.subinc_chi_edu_area_mno3.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl4_3BindingSource, "area_mno", True))
+        Me.subinc_chi_edu_area_mno3.DataSource = Me.Areamst24BindingSource
+        Me.subinc_chi_edu_area_mno3.DisplayMember = "area_name"
+        Me.subinc_chi_edu_area_mno3.FormattingEnabled = True
+        Me.subinc_chi_edu_area_mno3.Location = New System.Drawing.Point(730, 19)
+        Me.subinc_chi_edu_area_mno3.Name = "subinc_chi_edu_area_mno3"
+        Me.subinc_chi_edu_area_mno3.Size = New System.Drawing.Size(100, 20)
+        Me.subinc_chi_edu_area_mno3.TabIndex = 0
+        Me.subinc_chi_edu_area_mno3.ValueMember = "area_name"
+        '
+        'subinc_chi_edu_area_label3
+        '
+        Me.subinc_chi_edu_area_label3.AutoSize = True
+        Me.subinc_chi_edu_area_label3.Location = New System.Drawing.Point(730, 3)
+        Me.subinc_chi_edu_area_label3.Name = "subinc_chi_edu_area_label3"
+        Me.subinc_chi_edu_area_label3.Size = New System.Drawing.Size(100, 12)
+        Me.subinc_chi_edu_area_label3.TabIndex = 1
+        Me.subinc_chi_edu_area_label3.Text = "住まい"
+        '
+        'subinc_chi_edu_study_mno3
+        '
+        Me.subinc_chi_edu_study_mno3.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl4_3BindingSource, "study_mno", True))
+        Me.subinc_chi_edu_study_mno3.DataSource = Me.Studymst24BindingSource
+        Me.subinc_chi_edu_study_mno3.DisplayMember = "study_name"
+        Me.subinc_chi_edu_study_mno3.FormattingEnabled = True
+        Me.subinc_chi_edu_study_mno3.Location = New System.Drawing.Point(620, 19)
+        Me.subinc_chi_edu_study_mno3.Name = "subinc_chi_edu_study_mno3"
+        Me.subinc_chi_edu_study_mno3.Size = New System.Drawing.Size(100, 20)
+        Me.subinc_chi_edu_study_mno3.TabIndex = 2
+        Me.subinc_chi_edu_study_mno3.ValueMember = "study_name"
+        '
+        'subinc_chi_edu_colleges_label3
+        '
+        Me.subinc_chi_edu_colleges_label3.AutoSize = True
+        Me.subinc_chi_edu_colleges_label3.Location = New System.Drawing.Point(620, 3)
+        Me.subinc_chi_edu_colleges_label3.Name = "subinc_chi_edu_colleges_label3"
+        Me.subinc_chi_edu_colleges_label3.Size = New System.Drawing.Size(100, 12)
+        Me.subinc_chi_edu_colleges_label3.TabIndex = 3
+        Me.subinc_chi_edu_colleges_label3.Text = "学部"
+        '
+        'subinc_chi_edu_college_mno3
+        '
+        Me.subinc_chi_edu_college_mno3.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl4_3BindingSource, "collenge_mno", True))
+        Me.subinc_chi_edu_college_mno3.DataSource = Me.Collengemst24BindingSource
+        Me.subinc_chi_edu_college_mno3.DisplayMember = "collenge_name"
+        Me.subinc_chi_edu_college_mno3.FormattingEnabled = True
+        Me.subinc_chi_edu_college_mno3.Location = New System.Drawing.Point(510, 19)
+        Me.subinc_chi_edu_college_mno3.Name = "subinc_chi_edu_college_mno3"
+        Me.subinc_chi_edu_college_mno3.Size = New System.Drawing.Size(100, 20)
+        Me.subinc_chi_edu_college_mno3.TabIndex = 4
+        Me.subinc_chi_edu_college_mno3.ValueMember = "collenge_name"
+        '
+        'subinc_chi_edu_high_school_mno3
+        '
+        Me.subinc_chi_edu_high_school_mno3.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl4_3BindingSource, "high_school_mno", True))
+        Me.subinc_chi_edu_high_school_mno3.DataSource = Me.Schoolmstsi2BindingSource
+        Me.subinc_chi_edu_high_school_mno3.DisplayMember = "school_name"
+        Me.subinc_chi_edu_high_school_mno3.FormattingEnabled = True
+        Me.subinc_chi_edu_high_school_mno3.Location = New System.Drawing.Point(400, 19)
+        Me.subinc_chi_edu_high_school_mno3.Name = "subinc_chi_edu_high_school_mno3"
+        Me.subinc_chi_edu_high_school_mno3.Size = New System.Drawing.Size(100, 20)
+        Me.subinc_chi_edu_high_school_mno3.TabIndex = 5
+        Me.subinc_chi_edu_high_school_mno3.ValueMember = "school_name"
+        '
+        'subinc_chi_edu_mid_school_mno3
+        '
+        Me.subinc_chi_edu_mid_school_mno3.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl4_3BindingSource, "mid_school_mno", True))
+        Me.subinc_chi_edu_mid_school_mno3.DataSource = Me.Schoolmstsi21BindingSource
+        Me.subinc_chi_edu_mid_school_mno3.DisplayMember = "school_name"
+        Me.subinc_chi_edu_mid_school_mno3.FormattingEnabled = True
+        Me.subinc_chi_edu_mid_school_mno3.Location = New System.Drawing.Point(290, 19)
+        Me.subinc_chi_edu_mid_school_mno3.Name = "subinc_chi_edu_mid_school_mno3"
+        Me.subinc_chi_edu_mid_school_mno3.Size = New System.Drawing.Size(100, 20)
+        Me.subinc_chi_edu_mid_school_mno3.TabIndex = 6
+        Me.subinc_chi_edu_mid_school_mno3.ValueMember = "school_name"
+        '
+        'subinc_chi_edu_ele_school_mno3
+        '
+        Me.subinc_chi_edu_ele_school_mno3.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl4_3BindingSource, "ele_school_mno", True))
+        Me.subinc_chi_edu_ele_school_mno3.DataSource = Me.Schoolmstsi22BindingSource
+        Me.subinc_chi_edu_ele_school_mno3.DisplayMember = "school_name"
+        Me.subinc_chi_edu_ele_school_mno3.FormattingEnabled = True
+        Me.subinc_chi_edu_ele_school_mno3.Location = New System.Drawing.Point(180, 19)
+        Me.subinc_chi_edu_ele_school_mno3.Name = "subinc_chi_edu_ele_school_mno3"
+        Me.subinc_chi_edu_ele_school_mno3.Size = New System.Drawing.Size(100, 20)
+        Me.subinc_chi_edu_ele_school_mno3.TabIndex = 7
+        Me.subinc_chi_edu_ele_school_mno3.ValueMember = "school_name"
+        '
+        'subinc_chi_edu_kind_school_mno3
+        '
+        Me.subinc_chi_edu_kind_school_mno3.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl4_3BindingSource, "kind_school_mno", True))
+        Me.subinc_chi_edu_kind_school_mno3.DataSource = Me.Schoolmstsi23BindingSource
+        Me.subinc_chi_edu_kind_school_mno3.DisplayMember = "school_name"
+        Me.subinc_chi_edu_kind_school_mno3.FormattingEnabled = True
+        Me.subinc_chi_edu_kind_school_mno3.Location = New System.Drawing.Point(70, 19)
+        Me.subinc_chi_edu_kind_school_mno3.Name = "subinc_chi_edu_kind_school_mno3"
+        Me.subinc_chi_edu_kind_school_mno3.Size = New System.Drawing.Size(100, 20)
+        Me.subinc_chi_edu_kind_school_mno3.TabIndex = 8
+        Me.subinc_chi_edu_kind_school_mno3.ValueMember = "school_name"
+        '
+        'subinc_chi_edu_school_type_label3
+        '
+        Me.subinc_chi_edu_school_type_label3.AutoSize = True
+        Me.subinc_chi_edu_school_type_label3.Location = New System.Drawing.Point(5, 24)
+        Me.subinc_chi_edu_school_type_label3.Name = "subinc_chi_edu_school_type_label3"
+        Me.subinc_chi_edu_school_type_label3.Size = New System.Drawing.Size(60, 12)
+        Me.subinc_chi_edu_school_type_label3.TabIndex = 9
+        Me.subinc_chi_edu_school_type_label3.Text = "学校種別"
+        '
+        'subinc_chi_edu_college_label3
+        '
+        Me.subinc_chi_edu_college_label3.AutoSize = True
+        Me.subinc_chi_edu_college_label3.Location = New System.Drawing.Point(510, 3)
+        Me.subinc_chi_edu_college_label3.Name = "subinc_chi_edu_college_label3"
+        Me.subinc_chi_edu_college_label3.Size = New System.Drawing.Size(100, 12)
+        Me.subinc_chi_edu_college_label3.TabIndex = 10
+        Me.subinc_chi_edu_college_label3.Text = "大学"
+        '
+        'subinc_chi_edu_high_school_label3
+        '
+        Me.subinc_chi_edu_high_school_label3.AutoSize = True
+        Me.subinc_chi_edu_high_school_label3.Location = New System.Drawing.Point(400, 3)
+        Me.subinc_chi_edu_high_school_label3.Name = "subinc_chi_edu_high_school_label3"
+        Me.subinc_chi_edu_high_school_label3.Size = New System.Drawing.Size(100, 12)
+        Me.subinc_chi_edu_high_school_label3.TabIndex = 11
+        Me.subinc_chi_edu_high_school_label3.Text = "高校"
+        '
+        'subinc_chi_edu_mid_school_label3
+        '
+        Me.subinc_chi_edu_mid_school_label3.AutoSize = True
+        Me.subinc_chi_edu_mid_school_label3.Location = New System.Drawing.Point(290, 3)
+        Me.subinc_chi_edu_mid_school_label3.Name = "subinc_chi_edu_mid_school_label3"
+        Me.subinc_chi_edu_mid_school_label3.Size = New System.Drawing.Size(100, 12)
+        Me.subinc_chi_edu_mid_school_label3.TabIndex = 12
+        Me.subinc_chi_edu_mid_school_label3.Text = "中学校"
+        '
+        'subinc_chi_edu_ele_school_label3
+        '
+        Me.subinc_chi_edu_ele_school_label3.AutoSize = True
+        Me.subinc_chi_edu_ele_school_label3.Location = New System.Drawing.Point(180, 3)
+        Me.subinc_chi_edu_ele_school_label3.Name = "subinc_chi_edu_ele_school_label3"
+        Me.subinc_chi_edu_ele_school_label3.Size = New System.Drawing.Size(100, 12)
+        Me.subinc_chi_edu_ele_school_label3.TabIndex = 13
+        Me.subinc_chi_edu_ele_school_label3.Text = "小学校"
+        '
+        'subinc_chi_edu_kind_school_label3
+        '
+        Me.subinc_chi_edu_kind_school_label3.AutoSize = True
+        Me.subinc_chi_edu_kind_school_label3.Location = New System.Drawing.Point(70, 3)
+        Me.subinc_chi_edu_kind_school_label3.Name = "subinc_chi_edu_kind_school_label3"
+        Me.subinc_chi_edu_kind_school_label3.Size = New System.Drawing.Size(100, 12)
+        Me.subinc_chi_edu_kind_school_label3.TabIndex = 14
+        Me.subinc_chi_edu_kind_school_label3.Text = "幼稚園"
+        '
+        'subinc_chi_edu_all_val_panel3
+        '
+        Me.subinc_chi_edu_all_val_panel3.Controls.Add(Me.subinc_chi_edu_all_val_label3)
+        Me.subinc_chi_edu_all_val_panel3.Controls.Add(Me.subinc_chi_edu_all_upval_label3)
+        Me.subinc_chi_edu_all_val_panel3.Controls.Add(Me.subinc_chi_edu_all_vals_label3)
+        Me.subinc_chi_edu_all_val_panel3.Location = New System.Drawing.Point(851, 74)
+        Me.subinc_chi_edu_all_val_panel3.Name = "subinc_chi_edu_all_val_panel3"
+        Me.subinc_chi_edu_all_val_panel3.Size = New System.Drawing.Size(91, 46)
+        Me.subinc_chi_edu_all_val_panel3.TabIndex = 11
+        '
+        'subinc_chi_edu_all_val_label3
+        '
+        Me.subinc_chi_edu_all_val_label3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_3BindingSource, "all_val", True))
+        Me.subinc_chi_edu_all_val_label3.Location = New System.Drawing.Point(3, 17)
+        Me.subinc_chi_edu_all_val_label3.Name = "subinc_chi_edu_all_val_label3"
+        Me.subinc_chi_edu_all_val_label3.Size = New System.Drawing.Size(80, 12)
+        Me.subinc_chi_edu_all_val_label3.TabIndex = 0
+        '
+        'subinc_chi_edu_all_upval_label3
+        '
+        Me.subinc_chi_edu_all_upval_label3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_3BindingSource, "upall_val", True))
+        Me.subinc_chi_edu_all_upval_label3.Location = New System.Drawing.Point(3, 30)
+        Me.subinc_chi_edu_all_upval_label3.Name = "subinc_chi_edu_all_upval_label3"
+        Me.subinc_chi_edu_all_upval_label3.Size = New System.Drawing.Size(80, 12)
+        Me.subinc_chi_edu_all_upval_label3.TabIndex = 1
+        '
+        'subinc_chi_edu_all_vals_label3
+        '
+        Me.subinc_chi_edu_all_vals_label3.AutoSize = True
+        Me.subinc_chi_edu_all_vals_label3.Location = New System.Drawing.Point(3, 3)
+        Me.subinc_chi_edu_all_vals_label3.Name = "subinc_chi_edu_all_vals_label3"
+        Me.subinc_chi_edu_all_vals_label3.Size = New System.Drawing.Size(60, 12)
+        Me.subinc_chi_edu_all_vals_label3.TabIndex = 2
+        Me.subinc_chi_edu_all_vals_label3.Text = "合計金額"
+        '
+        'subinc_chi_edu4
+        '
+        Me.subinc_chi_edu4.Controls.Add(Me.subinc_chi_edu_grade_label4)
+        Me.subinc_chi_edu4.Controls.Add(Me.subinc_chi_edu_year_label4)
+        Me.subinc_chi_edu4.Controls.Add(Me.subinc_chi_edu_year_text4)
+        Me.subinc_chi_edu4.Controls.Add(Me.subinc_chi_edu_status_label4)
+        Me.subinc_chi_edu4.Controls.Add(Me.subinc_chi_edu_status_combo4)
+        Me.subinc_chi_edu4.Controls.Add(Me.subinc_chi_edu_fs_age_label4)
+        Me.subinc_chi_edu4.Controls.Add(Me.subinc_chi_edu_age_label4)
+        Me.subinc_chi_edu4.Controls.Add(Me.subinc_chi_edu_fsno_label4)
+        Me.subinc_chi_edu4.Controls.Add(Me.subinc_chi_edu_fsno_text4)
+        Me.subinc_chi_edu4.Controls.Add(Me.subinc_chi_edu_school_val_panel4)
+        Me.subinc_chi_edu4.Controls.Add(Me.subinc_chi_edu_school_type_panel4)
+        Me.subinc_chi_edu4.Controls.Add(Me.subinc_chi_edu_all_val_panel4)
+        Me.subinc_chi_edu4.Dock = System.Windows.Forms.DockStyle.Top
+        Me.subinc_chi_edu4.Location = New System.Drawing.Point(6, 422)
+        Me.subinc_chi_edu4.Name = "subinc_chi_edu4"
+        Me.subinc_chi_edu4.Size = New System.Drawing.Size(951, 124)
+        Me.subinc_chi_edu4.TabIndex = 5
+        '
+        'subinc_chi_edu_grade_label4
+        '
+        Me.subinc_chi_edu_grade_label4.AutoSize = True
+        Me.subinc_chi_edu_grade_label4.Location = New System.Drawing.Point(413, 8)
+        Me.subinc_chi_edu_grade_label4.Name = "subinc_chi_edu_grade_label4"
+        Me.subinc_chi_edu_grade_label4.Size = New System.Drawing.Size(30, 12)
+        Me.subinc_chi_edu_grade_label4.TabIndex = 0
+        Me.subinc_chi_edu_grade_label4.Text = "年生"
+        '
+        'subinc_chi_edu_year_label4
+        '
+        Me.subinc_chi_edu_year_label4.AutoSize = True
+        Me.subinc_chi_edu_year_label4.Location = New System.Drawing.Point(351, 8)
+        Me.subinc_chi_edu_year_label4.Name = "subinc_chi_edu_year_label4"
+        Me.subinc_chi_edu_year_label4.Size = New System.Drawing.Size(30, 12)
+        Me.subinc_chi_edu_year_label4.TabIndex = 1
+        Me.subinc_chi_edu_year_label4.Text = "学年"
+        '
+        'subinc_chi_edu_year_text4
+        '
+        Me.subinc_chi_edu_year_text4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_4BindingSource, "sch_status_grade", True))
+        Me.subinc_chi_edu_year_text4.Location = New System.Drawing.Point(387, 8)
+        Me.subinc_chi_edu_year_text4.Name = "subinc_chi_edu_year_text4"
+        Me.subinc_chi_edu_year_text4.Size = New System.Drawing.Size(20, 12)
+        Me.subinc_chi_edu_year_text4.TabIndex = 2
+        '
+        'subinc_chi_edu_status_label4
+        '
+        Me.subinc_chi_edu_status_label4.AutoSize = True
+        Me.subinc_chi_edu_status_label4.Location = New System.Drawing.Point(229, 8)
+        Me.subinc_chi_edu_status_label4.Name = "subinc_chi_edu_status_label4"
+        Me.subinc_chi_edu_status_label4.Size = New System.Drawing.Size(50, 12)
+        Me.subinc_chi_edu_status_label4.TabIndex = 3
+        Me.subinc_chi_edu_status_label4.Text = "就学状況"
+        '
+        'subinc_chi_edu_status_combo4
+        '
+        Me.subinc_chi_edu_status_combo4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_4BindingSource, "sch_status_mno", True))
+        Me.subinc_chi_edu_status_combo4.Location = New System.Drawing.Point(285, 8)
+        Me.subinc_chi_edu_status_combo4.Name = "subinc_chi_edu_status_combo4"
+        Me.subinc_chi_edu_status_combo4.Size = New System.Drawing.Size(60, 12)
+        Me.subinc_chi_edu_status_combo4.TabIndex = 4
+        '
+        'subinc_chi_edu_fs_age_label4
+        '
+        Me.subinc_chi_edu_fs_age_label4.AutoSize = True
+        Me.subinc_chi_edu_fs_age_label4.Location = New System.Drawing.Point(183, 8)
+        Me.subinc_chi_edu_fs_age_label4.Name = "subinc_chi_edu_fs_age_label4"
+        Me.subinc_chi_edu_fs_age_label4.Size = New System.Drawing.Size(40, 12)
+        Me.subinc_chi_edu_fs_age_label4.TabIndex = 5
+        '
+        'subinc_chi_edu_age_label4
+        '
+        Me.subinc_chi_edu_age_label4.AutoSize = True
+        Me.subinc_chi_edu_age_label4.Location = New System.Drawing.Point(147, 8)
+        Me.subinc_chi_edu_age_label4.Name = "subinc_chi_edu_age_label4"
+        Me.subinc_chi_edu_age_label4.Size = New System.Drawing.Size(30, 12)
+        Me.subinc_chi_edu_age_label4.TabIndex = 6
+        Me.subinc_chi_edu_age_label4.Text = "年齢"
+        '
+        'subinc_chi_edu_fsno_label4
+        '
+        Me.subinc_chi_edu_fsno_label4.AutoSize = True
+        Me.subinc_chi_edu_fsno_label4.Location = New System.Drawing.Point(5, 8)
+        Me.subinc_chi_edu_fsno_label4.Name = "subinc_chi_edu_fsno_label4"
+        Me.subinc_chi_edu_fsno_label4.Size = New System.Drawing.Size(40, 12)
+        Me.subinc_chi_edu_fsno_label4.TabIndex = 7
+        Me.subinc_chi_edu_fsno_label4.Text = "お子様"
+        '
+        'subinc_chi_edu_fsno_text4
+        '
+        Me.subinc_chi_edu_fsno_text4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_4BindingSource, "child_edu_fs_no", True))
+        Me.subinc_chi_edu_fsno_text4.Location = New System.Drawing.Point(51, 8)
+        Me.subinc_chi_edu_fsno_text4.Name = "subinc_chi_edu_fsno_text4"
+        Me.subinc_chi_edu_fsno_text4.Size = New System.Drawing.Size(90, 12)
+        Me.subinc_chi_edu_fsno_text4.TabIndex = 8
+        '
+        'subinc_chi_edu_school_val_panel4
+        '
+        Me.subinc_chi_edu_school_val_panel4.Controls.Add(Me.subinc_chi_edu_ele_school_val4)
+        Me.subinc_chi_edu_school_val_panel4.Controls.Add(Me.subinc_chi_edu_mid_school_val4)
+        Me.subinc_chi_edu_school_val_panel4.Controls.Add(Me.subinc_chi_edu_high_school_val4)
+        Me.subinc_chi_edu_school_val_panel4.Controls.Add(Me.subinc_chi_edu_college_school_val4)
+        Me.subinc_chi_edu_school_val_panel4.Controls.Add(Me.subinc_chi_edu_kind_school_val4)
+        Me.subinc_chi_edu_school_val_panel4.Controls.Add(Me.subinc_chi_edu_colleges_val_label4)
+        Me.subinc_chi_edu_school_val_panel4.Controls.Add(Me.subinc_chi_edu_college_val_det_btn4)
+        Me.subinc_chi_edu_school_val_panel4.Controls.Add(Me.subinc_chi_edu_college_val_label4)
+        Me.subinc_chi_edu_school_val_panel4.Controls.Add(Me.subinc_chi_edu_high_val_det_btn4)
+        Me.subinc_chi_edu_school_val_panel4.Controls.Add(Me.subinc_chi_edu_high_val_label4)
+        Me.subinc_chi_edu_school_val_panel4.Controls.Add(Me.subinc_chi_edu_mid_val_det_btn4)
+        Me.subinc_chi_edu_school_val_panel4.Controls.Add(Me.subinc_chi_edu_mid_val_label4)
+        Me.subinc_chi_edu_school_val_panel4.Controls.Add(Me.subinc_chi_edu_ele_val_det_btn4)
+        Me.subinc_chi_edu_school_val_panel4.Controls.Add(Me.subinc_chi_edu_ele_val_label4)
+        Me.subinc_chi_edu_school_val_panel4.Controls.Add(Me.subinc_chi_edu_kind_val_det_btn4)
+        Me.subinc_chi_edu_school_val_panel4.Controls.Add(Me.subinc_chi_edu_kind_val_label4)
+        Me.subinc_chi_edu_school_val_panel4.Controls.Add(Me.subinc_chi_edu_school_val_label4)
+        Me.subinc_chi_edu_school_val_panel4.Controls.Add(Me.subinc_chi_edu_school_test_val_btn4)
+        Me.subinc_chi_edu_school_val_panel4.Location = New System.Drawing.Point(3, 74)
+        Me.subinc_chi_edu_school_val_panel4.Name = "subinc_chi_edu_school_val_panel4"
+        Me.subinc_chi_edu_school_val_panel4.Size = New System.Drawing.Size(845, 46)
+        Me.subinc_chi_edu_school_val_panel4.TabIndex = 9
+        '
+        'subinc_chi_edu_ele_school_val4
+        '
+        Me.subinc_chi_edu_ele_school_val4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_4BindingSource, "ele_school_val", True))
+        Me.subinc_chi_edu_ele_school_val4.Location = New System.Drawing.Point(180, 19)
+        Me.subinc_chi_edu_ele_school_val4.Name = "subinc_chi_edu_ele_school_val4"
+        Me.subinc_chi_edu_ele_school_val4.Size = New System.Drawing.Size(58, 19)
+        Me.subinc_chi_edu_ele_school_val4.TabIndex = 0
+        '
+        'subinc_chi_edu_mid_school_val4
+        '
+        Me.subinc_chi_edu_mid_school_val4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_4BindingSource, "mid_school_val", True))
+        Me.subinc_chi_edu_mid_school_val4.Location = New System.Drawing.Point(290, 19)
+        Me.subinc_chi_edu_mid_school_val4.Name = "subinc_chi_edu_mid_school_val4"
+        Me.subinc_chi_edu_mid_school_val4.Size = New System.Drawing.Size(58, 19)
+        Me.subinc_chi_edu_mid_school_val4.TabIndex = 1
+        '
+        'subinc_chi_edu_high_school_val4
+        '
+        Me.subinc_chi_edu_high_school_val4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_4BindingSource, "high_school_val", True))
+        Me.subinc_chi_edu_high_school_val4.Location = New System.Drawing.Point(400, 19)
+        Me.subinc_chi_edu_high_school_val4.Name = "subinc_chi_edu_high_school_val4"
+        Me.subinc_chi_edu_high_school_val4.Size = New System.Drawing.Size(58, 19)
+        Me.subinc_chi_edu_high_school_val4.TabIndex = 2
+        '
+        'subinc_chi_edu_college_school_val4
+        '
+        Me.subinc_chi_edu_college_school_val4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_4BindingSource, "univ_school_val", True))
+        Me.subinc_chi_edu_college_school_val4.Location = New System.Drawing.Point(510, 19)
+        Me.subinc_chi_edu_college_school_val4.Name = "subinc_chi_edu_college_school_val4"
+        Me.subinc_chi_edu_college_school_val4.Size = New System.Drawing.Size(58, 19)
+        Me.subinc_chi_edu_college_school_val4.TabIndex = 3
+        '
+        'subinc_chi_edu_kind_school_val4
+        '
+        Me.subinc_chi_edu_kind_school_val4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_4BindingSource, "kind_school_val", True))
+        Me.subinc_chi_edu_kind_school_val4.Location = New System.Drawing.Point(70, 19)
+        Me.subinc_chi_edu_kind_school_val4.Name = "subinc_chi_edu_kind_school_val4"
+        Me.subinc_chi_edu_kind_school_val4.Size = New System.Drawing.Size(58, 19)
+        Me.subinc_chi_edu_kind_school_val4.TabIndex = 4
+        '
+        'subinc_chi_edu_colleges_val_label4
+        '
+        Me.subinc_chi_edu_colleges_val_label4.AutoSize = True
+        Me.subinc_chi_edu_colleges_val_label4.Location = New System.Drawing.Point(620, 3)
+        Me.subinc_chi_edu_colleges_val_label4.Name = "subinc_chi_edu_colleges_val_label4"
+        Me.subinc_chi_edu_colleges_val_label4.Size = New System.Drawing.Size(100, 12)
+        Me.subinc_chi_edu_colleges_val_label4.TabIndex = 5
+        Me.subinc_chi_edu_colleges_val_label4.Text = "大学等"
+        '
+        'subinc_chi_edu_college_val_det_btn4
+        '
+        Me.subinc_chi_edu_college_val_det_btn4.Location = New System.Drawing.Point(570, 18)
+        Me.subinc_chi_edu_college_val_det_btn4.Name = "subinc_chi_edu_college_val_det_btn4"
+        Me.subinc_chi_edu_college_val_det_btn4.Size = New System.Drawing.Size(40, 21)
+        Me.subinc_chi_edu_college_val_det_btn4.TabIndex = 6
+        Me.subinc_chi_edu_college_val_det_btn4.Text = "詳細"
+        Me.subinc_chi_edu_college_val_det_btn4.UseVisualStyleBackColor = True
+        '
+        'subinc_chi_edu_college_val_label4
+        '
+        Me.subinc_chi_edu_college_val_label4.AutoSize = True
+        Me.subinc_chi_edu_college_val_label4.Location = New System.Drawing.Point(510, 3)
+        Me.subinc_chi_edu_college_val_label4.Name = "subinc_chi_edu_college_val_label4"
+        Me.subinc_chi_edu_college_val_label4.Size = New System.Drawing.Size(100, 12)
+        Me.subinc_chi_edu_college_val_label4.TabIndex = 7
+        Me.subinc_chi_edu_college_val_label4.Text = "大学"
+        '
+        'subinc_chi_edu_high_val_det_btn4
+        '
+        Me.subinc_chi_edu_high_val_det_btn4.Location = New System.Drawing.Point(460, 18)
+        Me.subinc_chi_edu_high_val_det_btn4.Name = "subinc_chi_edu_high_val_det_btn4"
+        Me.subinc_chi_edu_high_val_det_btn4.Size = New System.Drawing.Size(40, 21)
+        Me.subinc_chi_edu_high_val_det_btn4.TabIndex = 8
+        Me.subinc_chi_edu_high_val_det_btn4.Text = "詳細"
+        Me.subinc_chi_edu_high_val_det_btn4.UseVisualStyleBackColor = True
+        '
+        'subinc_chi_edu_high_val_label4
+        '
+        Me.subinc_chi_edu_high_val_label4.AutoSize = True
+        Me.subinc_chi_edu_high_val_label4.Location = New System.Drawing.Point(400, 3)
+        Me.subinc_chi_edu_high_val_label4.Name = "subinc_chi_edu_high_val_label4"
+        Me.subinc_chi_edu_high_val_label4.Size = New System.Drawing.Size(100, 12)
+        Me.subinc_chi_edu_high_val_label4.TabIndex = 9
+        Me.subinc_chi_edu_high_val_label4.Text = "高校"
+        '
+        'subinc_chi_edu_mid_val_det_btn4
+        '
+        Me.subinc_chi_edu_mid_val_det_btn4.Location = New System.Drawing.Point(350, 18)
+        Me.subinc_chi_edu_mid_val_det_btn4.Name = "subinc_chi_edu_mid_val_det_btn4"
+        Me.subinc_chi_edu_mid_val_det_btn4.Size = New System.Drawing.Size(40, 21)
+        Me.subinc_chi_edu_mid_val_det_btn4.TabIndex = 10
+        Me.subinc_chi_edu_mid_val_det_btn4.Text = "詳細"
+        Me.subinc_chi_edu_mid_val_det_btn4.UseVisualStyleBackColor = True
+        '
+        'subinc_chi_edu_mid_val_label4
+        '
+        Me.subinc_chi_edu_mid_val_label4.AutoSize = True
+        Me.subinc_chi_edu_mid_val_label4.Location = New System.Drawing.Point(290, 3)
+        Me.subinc_chi_edu_mid_val_label4.Name = "subinc_chi_edu_mid_val_label4"
+        Me.subinc_chi_edu_mid_val_label4.Size = New System.Drawing.Size(100, 12)
+        Me.subinc_chi_edu_mid_val_label4.TabIndex = 11
+        Me.subinc_chi_edu_mid_val_label4.Text = "中学校"
+        '
+        'subinc_chi_edu_ele_val_det_btn4
+        '
+        Me.subinc_chi_edu_ele_val_det_btn4.Location = New System.Drawing.Point(240, 18)
+        Me.subinc_chi_edu_ele_val_det_btn4.Name = "subinc_chi_edu_ele_val_det_btn4"
+        Me.subinc_chi_edu_ele_val_det_btn4.Size = New System.Drawing.Size(40, 21)
+        Me.subinc_chi_edu_ele_val_det_btn4.TabIndex = 12
+        Me.subinc_chi_edu_ele_val_det_btn4.Text = "詳細"
+        Me.subinc_chi_edu_ele_val_det_btn4.UseVisualStyleBackColor = True
+        '
+        'subinc_chi_edu_ele_val_label4
+        '
+        Me.subinc_chi_edu_ele_val_label4.AutoSize = True
+        Me.subinc_chi_edu_ele_val_label4.Location = New System.Drawing.Point(180, 3)
+        Me.subinc_chi_edu_ele_val_label4.Name = "subinc_chi_edu_ele_val_label4"
+        Me.subinc_chi_edu_ele_val_label4.Size = New System.Drawing.Size(100, 12)
+        Me.subinc_chi_edu_ele_val_label4.TabIndex = 13
+        Me.subinc_chi_edu_ele_val_label4.Text = "小学校"
+        '
+        'subinc_chi_edu_kind_val_det_btn4
+        '
+        Me.subinc_chi_edu_kind_val_det_btn4.Location = New System.Drawing.Point(130, 18)
+        Me.subinc_chi_edu_kind_val_det_btn4.Name = "subinc_chi_edu_kind_val_det_btn4"
+        Me.subinc_chi_edu_kind_val_det_btn4.Size = New System.Drawing.Size(40, 21)
+        Me.subinc_chi_edu_kind_val_det_btn4.TabIndex = 14
+        Me.subinc_chi_edu_kind_val_det_btn4.Text = "詳細"
+        Me.subinc_chi_edu_kind_val_det_btn4.UseVisualStyleBackColor = True
+        '
+        'subinc_chi_edu_kind_val_label4
+        '
+        Me.subinc_chi_edu_kind_val_label4.AutoSize = True
+        Me.subinc_chi_edu_kind_val_label4.Location = New System.Drawing.Point(70, 3)
+        Me.subinc_chi_edu_kind_val_label4.Name = "subinc_chi_edu_kind_val_label4"
+        Me.subinc_chi_edu_kind_val_label4.Size = New System.Drawing.Size(100, 12)
+        Me.subinc_chi_edu_kind_val_label4.TabIndex = 15
+        Me.subinc_chi_edu_kind_val_label4.Text = "幼稚園"
+        '
+        'subinc_chi_edu_school_val_label4
+        '
+        Me.subinc_chi_edu_school_val_label4.AutoSize = True
+        Me.subinc_chi_edu_school_val_label4.Location = New System.Drawing.Point(5, 24)
+        Me.subinc_chi_edu_school_val_label4.Name = "subinc_chi_edu_school_val_label4"
+        Me.subinc_chi_edu_school_val_label4.Size = New System.Drawing.Size(60, 12)
+        Me.subinc_chi_edu_school_val_label4.TabIndex = 16
+        Me.subinc_chi_edu_school_val_label4.Text = "教育費"
+        '
+        'subinc_chi_edu_school_test_val_btn4
+        '
+        Me.subinc_chi_edu_school_test_val_btn4.Location = New System.Drawing.Point(620, 17)
+        Me.subinc_chi_edu_school_test_val_btn4.Name = "subinc_chi_edu_school_test_val_btn4"
+        Me.subinc_chi_edu_school_test_val_btn4.Size = New System.Drawing.Size(100, 23)
+        Me.subinc_chi_edu_school_test_val_btn4.TabIndex = 17
+        Me.subinc_chi_edu_school_test_val_btn4.Text = "教育費参考資料"
+        Me.subinc_chi_edu_school_test_val_btn4.UseVisualStyleBackColor = True
+        '
+        'subinc_chi_edu_school_type_panel4
+        '
+        Me.subinc_chi_edu_school_type_panel4.Controls.Add(Me.subinc_chi_edu_area_mno4)
+        Me.subinc_chi_edu_school_type_panel4.Controls.Add(Me.subinc_chi_edu_area_label4)
+        Me.subinc_chi_edu_school_type_panel4.Controls.Add(Me.subinc_chi_edu_study_mno4)
+        Me.subinc_chi_edu_school_type_panel4.Controls.Add(Me.subinc_chi_edu_colleges_label4)
+        Me.subinc_chi_edu_school_type_panel4.Controls.Add(Me.subinc_chi_edu_college_mno4)
+        Me.subinc_chi_edu_school_type_panel4.Controls.Add(Me.subinc_chi_edu_high_school_mno4)
+        Me.subinc_chi_edu_school_type_panel4.Controls.Add(Me.subinc_chi_edu_mid_school_mno4)
+        Me.subinc_chi_edu_school_type_panel4.Controls.Add(Me.subinc_chi_edu_ele_school_mno4)
+        Me.subinc_chi_edu_school_type_panel4.Controls.Add(Me.subinc_chi_edu_kind_school_mno4)
+        Me.subinc_chi_edu_school_type_panel4.Controls.Add(Me.subinc_chi_edu_school_type_label4)
+        Me.subinc_chi_edu_school_type_panel4.Controls.Add(Me.subinc_chi_edu_college_label4)
+        Me.subinc_chi_edu_school_type_panel4.Controls.Add(Me.subinc_chi_edu_high_school_label4)
+        Me.subinc_chi_edu_school_type_panel4.Controls.Add(Me.subinc_chi_edu_mid_school_label4)
+        Me.subinc_chi_edu_school_type_panel4.Controls.Add(Me.subinc_chi_edu_ele_school_label4)
+        Me.subinc_chi_edu_school_type_panel4.Controls.Add(Me.subinc_chi_edu_kind_school_label4)
+        Me.subinc_chi_edu_school_type_panel4.Location = New System.Drawing.Point(3, 26)
+        Me.subinc_chi_edu_school_type_panel4.Name = "subinc_chi_edu_school_type_panel4"
+        Me.subinc_chi_edu_school_type_panel4.Size = New System.Drawing.Size(941, 46)
+        Me.subinc_chi_edu_school_type_panel4.TabIndex = 10
+        '
+        'subinc_chi_edu_area_mno4
+        '
+        Me.subinc_chi_edu_area_mno4.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl4_4BindingSource, "area_mno", True))
+        Me.subinc_chi_edu_area_mno4.DataSource = Me.Areamst34BindingSource
+        Me.subinc_chi_edu_area_mno4.DisplayMember = "area_name"
+        Me.subinc_chi_edu_area_mno4.FormattingEnabled = True
+        Me.subinc_chi_edu_area_mno4.Location = New System.Drawing.Point(730, 19)
+        Me.subinc_chi_edu_area_mno4.Name = "subinc_chi_edu_area_mno4"
+        Me.subinc_chi_edu_area_mno4.Size = New System.Drawing.Size(100, 20)
+        Me.subinc_chi_edu_area_mno4.TabIndex = 0
+        Me.subinc_chi_edu_area_mno4.ValueMember = "area_name"
+        '
+        'subinc_chi_edu_area_label4
+        '
+        Me.subinc_chi_edu_area_label4.AutoSize = True
+        Me.subinc_chi_edu_area_label4.Location = New System.Drawing.Point(730, 3)
+        Me.subinc_chi_edu_area_label4.Name = "subinc_chi_edu_area_label4"
+        Me.subinc_chi_edu_area_label4.Size = New System.Drawing.Size(100, 12)
+        Me.subinc_chi_edu_area_label4.TabIndex = 1
+        Me.subinc_chi_edu_area_label4.Text = "住まい"
+        '
+        'subinc_chi_edu_study_mno4
+        '
+        Me.subinc_chi_edu_study_mno4.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl4_4BindingSource, "study_mno", True))
+        Me.subinc_chi_edu_study_mno4.DataSource = Me.Studymst34BindingSource
+        Me.subinc_chi_edu_study_mno4.DisplayMember = "study_name"
+        Me.subinc_chi_edu_study_mno4.FormattingEnabled = True
+        Me.subinc_chi_edu_study_mno4.Location = New System.Drawing.Point(620, 19)
+        Me.subinc_chi_edu_study_mno4.Name = "subinc_chi_edu_study_mno4"
+        Me.subinc_chi_edu_study_mno4.Size = New System.Drawing.Size(100, 20)
+        Me.subinc_chi_edu_study_mno4.TabIndex = 2
+        Me.subinc_chi_edu_study_mno4.ValueMember = "study_name"
+        '
+        'subinc_chi_edu_colleges_label4
+        '
+        Me.subinc_chi_edu_colleges_label4.AutoSize = True
+        Me.subinc_chi_edu_colleges_label4.Location = New System.Drawing.Point(620, 3)
+        Me.subinc_chi_edu_colleges_label4.Name = "subinc_chi_edu_colleges_label4"
+        Me.subinc_chi_edu_colleges_label4.Size = New System.Drawing.Size(100, 12)
+        Me.subinc_chi_edu_colleges_label4.TabIndex = 3
+        Me.subinc_chi_edu_colleges_label4.Text = "学部"
+        '
+        'subinc_chi_edu_college_mno4
+        '
+        Me.subinc_chi_edu_college_mno4.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl4_4BindingSource, "collenge_mno", True))
+        Me.subinc_chi_edu_college_mno4.DataSource = Me.Collengemst34BindingSource
+        Me.subinc_chi_edu_college_mno4.DisplayMember = "collenge_name"
+        Me.subinc_chi_edu_college_mno4.FormattingEnabled = True
+        Me.subinc_chi_edu_college_mno4.Location = New System.Drawing.Point(510, 19)
+        Me.subinc_chi_edu_college_mno4.Name = "subinc_chi_edu_college_mno4"
+        Me.subinc_chi_edu_college_mno4.Size = New System.Drawing.Size(100, 20)
+        Me.subinc_chi_edu_college_mno4.TabIndex = 4
+        Me.subinc_chi_edu_college_mno4.ValueMember = "collenge_name"
+        '
+        'subinc_chi_edu_high_school_mno4
+        '
+        Me.subinc_chi_edu_high_school_mno4.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl4_4BindingSource, "high_school_mno", True))
+        Me.subinc_chi_edu_high_school_mno4.DataSource = Me.Schoolmstsi3BindingSource
+        Me.subinc_chi_edu_high_school_mno4.DisplayMember = "school_name"
+        Me.subinc_chi_edu_high_school_mno4.FormattingEnabled = True
+        Me.subinc_chi_edu_high_school_mno4.Location = New System.Drawing.Point(400, 19)
+        Me.subinc_chi_edu_high_school_mno4.Name = "subinc_chi_edu_high_school_mno4"
+        Me.subinc_chi_edu_high_school_mno4.Size = New System.Drawing.Size(100, 20)
+        Me.subinc_chi_edu_high_school_mno4.TabIndex = 5
+        Me.subinc_chi_edu_high_school_mno4.ValueMember = "school_name"
+        '
+        'subinc_chi_edu_mid_school_mno4
+        '
+        Me.subinc_chi_edu_mid_school_mno4.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl4_4BindingSource, "mid_school_mno", True))
+        Me.subinc_chi_edu_mid_school_mno4.DataSource = Me.Schoolmstsi31BindingSource
+        Me.subinc_chi_edu_mid_school_mno4.DisplayMember = "school_name"
+        Me.subinc_chi_edu_mid_school_mno4.FormattingEnabled = True
+        Me.subinc_chi_edu_mid_school_mno4.Location = New System.Drawing.Point(290, 19)
+        Me.subinc_chi_edu_mid_school_mno4.Name = "subinc_chi_edu_mid_school_mno4"
+        Me.subinc_chi_edu_mid_school_mno4.Size = New System.Drawing.Size(100, 20)
+        Me.subinc_chi_edu_mid_school_mno4.TabIndex = 6
+        Me.subinc_chi_edu_mid_school_mno4.ValueMember = "school_name"
+        '
+        'subinc_chi_edu_ele_school_mno4
+        '
+        Me.subinc_chi_edu_ele_school_mno4.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl4_4BindingSource, "ele_school_mno", True))
+        Me.subinc_chi_edu_ele_school_mno4.DataSource = Me.Schoolmstsi32BindingSource
+        Me.subinc_chi_edu_ele_school_mno4.DisplayMember = "school_name"
+        Me.subinc_chi_edu_ele_school_mno4.FormattingEnabled = True
+        Me.subinc_chi_edu_ele_school_mno4.Location = New System.Drawing.Point(180, 19)
+        Me.subinc_chi_edu_ele_school_mno4.Name = "subinc_chi_edu_ele_school_mno4"
+        Me.subinc_chi_edu_ele_school_mno4.Size = New System.Drawing.Size(100, 20)
+        Me.subinc_chi_edu_ele_school_mno4.TabIndex = 7
+        Me.subinc_chi_edu_ele_school_mno4.ValueMember = "school_name"
+        '
+        'subinc_chi_edu_kind_school_mno4
+        '
+        Me.subinc_chi_edu_kind_school_mno4.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl4_4BindingSource, "kind_school_mno", True))
+        Me.subinc_chi_edu_kind_school_mno4.DataSource = Me.Schoolmstsi33BindingSource
+        Me.subinc_chi_edu_kind_school_mno4.DisplayMember = "school_name"
+        Me.subinc_chi_edu_kind_school_mno4.FormattingEnabled = True
+        Me.subinc_chi_edu_kind_school_mno4.Location = New System.Drawing.Point(70, 19)
+        Me.subinc_chi_edu_kind_school_mno4.Name = "subinc_chi_edu_kind_school_mno4"
+        Me.subinc_chi_edu_kind_school_mno4.Size = New System.Drawing.Size(100, 20)
+        Me.subinc_chi_edu_kind_school_mno4.TabIndex = 8
+        Me.subinc_chi_edu_kind_school_mno4.ValueMember = "school_name"
+        '
+        'subinc_chi_edu_school_type_label4
+        '
+        Me.subinc_chi_edu_school_type_label4.AutoSize = True
+        Me.subinc_chi_edu_school_type_label4.Location = New System.Drawing.Point(5, 24)
+        Me.subinc_chi_edu_school_type_label4.Name = "subinc_chi_edu_school_type_label4"
+        Me.subinc_chi_edu_school_type_label4.Size = New System.Drawing.Size(60, 12)
+        Me.subinc_chi_edu_school_type_label4.TabIndex = 9
+        Me.subinc_chi_edu_school_type_label4.Text = "学校種別"
+        '
+        'subinc_chi_edu_college_label4
+        '
+        Me.subinc_chi_edu_college_label4.AutoSize = True
+        Me.subinc_chi_edu_college_label4.Location = New System.Drawing.Point(510, 3)
+        Me.subinc_chi_edu_college_label4.Name = "subinc_chi_edu_college_label4"
+        Me.subinc_chi_edu_college_label4.Size = New System.Drawing.Size(100, 12)
+        Me.subinc_chi_edu_college_label4.TabIndex = 10
+        Me.subinc_chi_edu_college_label4.Text = "大学"
+        '
+        'subinc_chi_edu_high_school_label4
+        '
+        Me.subinc_chi_edu_high_school_label4.AutoSize = True
+        Me.subinc_chi_edu_high_school_label4.Location = New System.Drawing.Point(400, 3)
+        Me.subinc_chi_edu_high_school_label4.Name = "subinc_chi_edu_high_school_label4"
+        Me.subinc_chi_edu_high_school_label4.Size = New System.Drawing.Size(100, 12)
+        Me.subinc_chi_edu_high_school_label4.TabIndex = 11
+        Me.subinc_chi_edu_high_school_label4.Text = "高校"
+        '
+        'subinc_chi_edu_mid_school_label4
+        '
+        Me.subinc_chi_edu_mid_school_label4.AutoSize = True
+        Me.subinc_chi_edu_mid_school_label4.Location = New System.Drawing.Point(290, 3)
+        Me.subinc_chi_edu_mid_school_label4.Name = "subinc_chi_edu_mid_school_label4"
+        Me.subinc_chi_edu_mid_school_label4.Size = New System.Drawing.Size(100, 12)
+        Me.subinc_chi_edu_mid_school_label4.TabIndex = 12
+        Me.subinc_chi_edu_mid_school_label4.Text = "中学校"
+        '
+        'subinc_chi_edu_ele_school_label4
+        '
+        Me.subinc_chi_edu_ele_school_label4.AutoSize = True
+        Me.subinc_chi_edu_ele_school_label4.Location = New System.Drawing.Point(180, 3)
+        Me.subinc_chi_edu_ele_school_label4.Name = "subinc_chi_edu_ele_school_label4"
+        Me.subinc_chi_edu_ele_school_label4.Size = New System.Drawing.Size(100, 12)
+        Me.subinc_chi_edu_ele_school_label4.TabIndex = 13
+        Me.subinc_chi_edu_ele_school_label4.Text = "小学校"
+        '
+        'subinc_chi_edu_kind_school_label4
+        '
+        Me.subinc_chi_edu_kind_school_label4.AutoSize = True
+        Me.subinc_chi_edu_kind_school_label4.Location = New System.Drawing.Point(70, 3)
+        Me.subinc_chi_edu_kind_school_label4.Name = "subinc_chi_edu_kind_school_label4"
+        Me.subinc_chi_edu_kind_school_label4.Size = New System.Drawing.Size(100, 12)
+        Me.subinc_chi_edu_kind_school_label4.TabIndex = 14
+        Me.subinc_chi_edu_kind_school_label4.Text = "幼稚園"
+        '
+        'subinc_chi_edu_all_val_panel4
+        '
+        Me.subinc_chi_edu_all_val_panel4.Controls.Add(Me.subinc_chi_edu_all_val_label4)
+        Me.subinc_chi_edu_all_val_panel4.Controls.Add(Me.subinc_chi_edu_all_upval_label4)
+        Me.subinc_chi_edu_all_val_panel4.Controls.Add(Me.subinc_chi_edu_all_vals_label4)
+        Me.subinc_chi_edu_all_val_panel4.Location = New System.Drawing.Point(851, 74)
+        Me.subinc_chi_edu_all_val_panel4.Name = "subinc_chi_edu_all_val_panel4"
+        Me.subinc_chi_edu_all_val_panel4.Size = New System.Drawing.Size(91, 46)
+        Me.subinc_chi_edu_all_val_panel4.TabIndex = 11
+        '
+        'subinc_chi_edu_all_val_label4
+        '
+        Me.subinc_chi_edu_all_val_label4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_4BindingSource, "all_val", True))
+        Me.subinc_chi_edu_all_val_label4.Location = New System.Drawing.Point(3, 17)
+        Me.subinc_chi_edu_all_val_label4.Name = "subinc_chi_edu_all_val_label4"
+        Me.subinc_chi_edu_all_val_label4.Size = New System.Drawing.Size(80, 12)
+        Me.subinc_chi_edu_all_val_label4.TabIndex = 0
+        '
+        'subinc_chi_edu_all_upval_label4
+        '
+        Me.subinc_chi_edu_all_upval_label4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_4BindingSource, "upall_val", True))
+        Me.subinc_chi_edu_all_upval_label4.Location = New System.Drawing.Point(3, 30)
+        Me.subinc_chi_edu_all_upval_label4.Name = "subinc_chi_edu_all_upval_label4"
+        Me.subinc_chi_edu_all_upval_label4.Size = New System.Drawing.Size(80, 12)
+        Me.subinc_chi_edu_all_upval_label4.TabIndex = 1
+        '
+        'subinc_chi_edu_all_vals_label4
+        '
+        Me.subinc_chi_edu_all_vals_label4.AutoSize = True
+        Me.subinc_chi_edu_all_vals_label4.Location = New System.Drawing.Point(3, 3)
+        Me.subinc_chi_edu_all_vals_label4.Name = "subinc_chi_edu_all_vals_label4"
+        Me.subinc_chi_edu_all_vals_label4.Size = New System.Drawing.Size(60, 12)
+        Me.subinc_chi_edu_all_vals_label4.TabIndex = 2
+        Me.subinc_chi_edu_all_vals_label4.Text = "合計金額"
+        '
         'subinc_chi_edu5
         '
         Me.subinc_chi_edu5.Controls.Add(Me.subinc_chi_edu_grade_label5)
@@ -5166,10 +7315,11 @@ Partial Class Form1
         Me.subinc_chi_edu5.Controls.Add(Me.subinc_chi_edu_school_val_panel5)
         Me.subinc_chi_edu5.Controls.Add(Me.subinc_chi_edu_school_type_panel5)
         Me.subinc_chi_edu5.Controls.Add(Me.subinc_chi_edu_all_val_panel5)
-        Me.subinc_chi_edu5.Location = New System.Drawing.Point(6, 38)
+        Me.subinc_chi_edu5.Dock = System.Windows.Forms.DockStyle.Top
+        Me.subinc_chi_edu5.Location = New System.Drawing.Point(6, 550)
         Me.subinc_chi_edu5.Name = "subinc_chi_edu5"
         Me.subinc_chi_edu5.Size = New System.Drawing.Size(951, 124)
-        Me.subinc_chi_edu5.TabIndex = 2
+        Me.subinc_chi_edu5.TabIndex = 6
         '
         'subinc_chi_edu_grade_label5
         '
@@ -5263,7 +7413,6 @@ Partial Class Form1
         Me.subinc_chi_edu_school_val_panel5.Controls.Add(Me.subinc_chi_edu_kind_val_det_btn5)
         Me.subinc_chi_edu_school_val_panel5.Controls.Add(Me.subinc_chi_edu_kind_val_label5)
         Me.subinc_chi_edu_school_val_panel5.Controls.Add(Me.subinc_chi_edu_school_val_label5)
-        Me.subinc_chi_edu_school_val_panel5.Controls.Add(Me.subinc_chi_edu_all_val_label5)
         Me.subinc_chi_edu_school_val_panel5.Controls.Add(Me.subinc_chi_edu_ele_school_val5)
         Me.subinc_chi_edu_school_val_panel5.Controls.Add(Me.subinc_chi_edu_mid_school_val5)
         Me.subinc_chi_edu_school_val_panel5.Controls.Add(Me.subinc_chi_edu_high_school_val5)
@@ -5390,21 +7539,13 @@ Partial Class Form1
         Me.subinc_chi_edu_school_val_label5.TabIndex = 12
         Me.subinc_chi_edu_school_val_label5.Text = "教育費"
         '
-        'subinc_chi_edu_all_val_label5
-        '
-        Me.subinc_chi_edu_all_val_label5.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_5BindingSource, "all_val", True))
-        Me.subinc_chi_edu_all_val_label5.Location = New System.Drawing.Point(3, 17)
-        Me.subinc_chi_edu_all_val_label5.Name = "subinc_chi_edu_all_val_label5"
-        Me.subinc_chi_edu_all_val_label5.Size = New System.Drawing.Size(80, 12)
-        Me.subinc_chi_edu_all_val_label5.TabIndex = 13
-        '
         'subinc_chi_edu_ele_school_val5
         '
         Me.subinc_chi_edu_ele_school_val5.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_5BindingSource, "ele_school_val", True))
         Me.subinc_chi_edu_ele_school_val5.Location = New System.Drawing.Point(180, 19)
         Me.subinc_chi_edu_ele_school_val5.Name = "subinc_chi_edu_ele_school_val5"
         Me.subinc_chi_edu_ele_school_val5.Size = New System.Drawing.Size(58, 19)
-        Me.subinc_chi_edu_ele_school_val5.TabIndex = 14
+        Me.subinc_chi_edu_ele_school_val5.TabIndex = 13
         '
         'subinc_chi_edu_mid_school_val5
         '
@@ -5412,7 +7553,7 @@ Partial Class Form1
         Me.subinc_chi_edu_mid_school_val5.Location = New System.Drawing.Point(290, 19)
         Me.subinc_chi_edu_mid_school_val5.Name = "subinc_chi_edu_mid_school_val5"
         Me.subinc_chi_edu_mid_school_val5.Size = New System.Drawing.Size(58, 19)
-        Me.subinc_chi_edu_mid_school_val5.TabIndex = 15
+        Me.subinc_chi_edu_mid_school_val5.TabIndex = 14
         '
         'subinc_chi_edu_high_school_val5
         '
@@ -5420,7 +7561,7 @@ Partial Class Form1
         Me.subinc_chi_edu_high_school_val5.Location = New System.Drawing.Point(400, 19)
         Me.subinc_chi_edu_high_school_val5.Name = "subinc_chi_edu_high_school_val5"
         Me.subinc_chi_edu_high_school_val5.Size = New System.Drawing.Size(58, 19)
-        Me.subinc_chi_edu_high_school_val5.TabIndex = 16
+        Me.subinc_chi_edu_high_school_val5.TabIndex = 15
         '
         'subinc_chi_edu_college_school_val5
         '
@@ -5428,14 +7569,14 @@ Partial Class Form1
         Me.subinc_chi_edu_college_school_val5.Location = New System.Drawing.Point(510, 19)
         Me.subinc_chi_edu_college_school_val5.Name = "subinc_chi_edu_college_school_val5"
         Me.subinc_chi_edu_college_school_val5.Size = New System.Drawing.Size(58, 19)
-        Me.subinc_chi_edu_college_school_val5.TabIndex = 17
+        Me.subinc_chi_edu_college_school_val5.TabIndex = 16
         '
         'subinc_chi_edu_school_test_val_btn5
         '
         Me.subinc_chi_edu_school_test_val_btn5.Location = New System.Drawing.Point(620, 17)
         Me.subinc_chi_edu_school_test_val_btn5.Name = "subinc_chi_edu_school_test_val_btn5"
         Me.subinc_chi_edu_school_test_val_btn5.Size = New System.Drawing.Size(100, 23)
-        Me.subinc_chi_edu_school_test_val_btn5.TabIndex = 18
+        Me.subinc_chi_edu_school_test_val_btn5.TabIndex = 17
         Me.subinc_chi_edu_school_test_val_btn5.Text = "教育費参考資料"
         Me.subinc_chi_edu_school_test_val_btn5.UseVisualStyleBackColor = True
         '
@@ -5620,6 +7761,7 @@ Partial Class Form1
         'subinc_chi_edu_all_val_panel5
         '
         Me.subinc_chi_edu_all_val_panel5.Controls.Add(Me.subinc_chi_edu_all_vals_label5)
+        Me.subinc_chi_edu_all_val_panel5.Controls.Add(Me.subinc_chi_edu_all_val_label5)
         Me.subinc_chi_edu_all_val_panel5.Controls.Add(Me.subinc_chi_edu_all_upval_label5)
         Me.subinc_chi_edu_all_val_panel5.Location = New System.Drawing.Point(851, 74)
         Me.subinc_chi_edu_all_val_panel5.Name = "subinc_chi_edu_all_val_panel5"
@@ -5635,995 +7777,21 @@ Partial Class Form1
         Me.subinc_chi_edu_all_vals_label5.TabIndex = 0
         Me.subinc_chi_edu_all_vals_label5.Text = "合計金額"
         '
+        'subinc_chi_edu_all_val_label5
+        '
+        Me.subinc_chi_edu_all_val_label5.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_5BindingSource, "all_val", True))
+        Me.subinc_chi_edu_all_val_label5.Location = New System.Drawing.Point(3, 17)
+        Me.subinc_chi_edu_all_val_label5.Name = "subinc_chi_edu_all_val_label5"
+        Me.subinc_chi_edu_all_val_label5.Size = New System.Drawing.Size(80, 12)
+        Me.subinc_chi_edu_all_val_label5.TabIndex = 1
+        '
         'subinc_chi_edu_all_upval_label5
         '
         Me.subinc_chi_edu_all_upval_label5.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_5BindingSource, "upall_val", True))
         Me.subinc_chi_edu_all_upval_label5.Location = New System.Drawing.Point(3, 30)
         Me.subinc_chi_edu_all_upval_label5.Name = "subinc_chi_edu_all_upval_label5"
         Me.subinc_chi_edu_all_upval_label5.Size = New System.Drawing.Size(80, 12)
-        Me.subinc_chi_edu_all_upval_label5.TabIndex = 1
-        '
-        'subinc_chi_edu8
-        '
-        Me.subinc_chi_edu8.Controls.Add(Me.subinc_chi_edu_grade_label8)
-        Me.subinc_chi_edu8.Controls.Add(Me.subinc_chi_edu_year_label8)
-        Me.subinc_chi_edu8.Controls.Add(Me.subinc_chi_edu_year_text8)
-        Me.subinc_chi_edu8.Controls.Add(Me.subinc_chi_edu_status_label8)
-        Me.subinc_chi_edu8.Controls.Add(Me.subinc_chi_edu_status_combo8)
-        Me.subinc_chi_edu8.Controls.Add(Me.subinc_chi_edu_fs_age_label8)
-        Me.subinc_chi_edu8.Controls.Add(Me.subinc_chi_edu_age_label8)
-        Me.subinc_chi_edu8.Controls.Add(Me.subinc_chi_edu_fsno_label8)
-        Me.subinc_chi_edu8.Controls.Add(Me.subinc_chi_edu_fsno_text8)
-        Me.subinc_chi_edu8.Controls.Add(Me.subinc_chi_edu_school_val_panel8)
-        Me.subinc_chi_edu8.Controls.Add(Me.subinc_chi_edu_school_type_panel8)
-        Me.subinc_chi_edu8.Controls.Add(Me.subinc_chi_edu_all_val_panel8)
-        Me.subinc_chi_edu8.Location = New System.Drawing.Point(6, 166)
-        Me.subinc_chi_edu8.Name = "subinc_chi_edu8"
-        Me.subinc_chi_edu8.Size = New System.Drawing.Size(951, 124)
-        Me.subinc_chi_edu8.TabIndex = 3
-        '
-        'subinc_chi_edu_grade_label8
-        '
-        Me.subinc_chi_edu_grade_label8.AutoSize = True
-        Me.subinc_chi_edu_grade_label8.Location = New System.Drawing.Point(413, 8)
-        Me.subinc_chi_edu_grade_label8.Name = "subinc_chi_edu_grade_label8"
-        Me.subinc_chi_edu_grade_label8.Size = New System.Drawing.Size(30, 12)
-        Me.subinc_chi_edu_grade_label8.TabIndex = 0
-        Me.subinc_chi_edu_grade_label8.Text = "年生"
-        '
-        'subinc_chi_edu_year_label8
-        '
-        Me.subinc_chi_edu_year_label8.AutoSize = True
-        Me.subinc_chi_edu_year_label8.Location = New System.Drawing.Point(351, 8)
-        Me.subinc_chi_edu_year_label8.Name = "subinc_chi_edu_year_label8"
-        Me.subinc_chi_edu_year_label8.Size = New System.Drawing.Size(30, 12)
-        Me.subinc_chi_edu_year_label8.TabIndex = 1
-        Me.subinc_chi_edu_year_label8.Text = "学年"
-        '
-        'subinc_chi_edu_year_text8
-        '
-        Me.subinc_chi_edu_year_text8.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_8BindingSource, "sch_status_grade", True))
-        Me.subinc_chi_edu_year_text8.Location = New System.Drawing.Point(387, 8)
-        Me.subinc_chi_edu_year_text8.Name = "subinc_chi_edu_year_text8"
-        Me.subinc_chi_edu_year_text8.Size = New System.Drawing.Size(20, 12)
-        Me.subinc_chi_edu_year_text8.TabIndex = 2
-        '
-        'subinc_chi_edu_status_label8
-        '
-        Me.subinc_chi_edu_status_label8.AutoSize = True
-        Me.subinc_chi_edu_status_label8.Location = New System.Drawing.Point(229, 8)
-        Me.subinc_chi_edu_status_label8.Name = "subinc_chi_edu_status_label8"
-        Me.subinc_chi_edu_status_label8.Size = New System.Drawing.Size(50, 12)
-        Me.subinc_chi_edu_status_label8.TabIndex = 3
-        Me.subinc_chi_edu_status_label8.Text = "就学状況"
-        '
-        'subinc_chi_edu_status_combo8
-        '
-        Me.subinc_chi_edu_status_combo8.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_8BindingSource, "sch_status_mno", True))
-        Me.subinc_chi_edu_status_combo8.Location = New System.Drawing.Point(285, 8)
-        Me.subinc_chi_edu_status_combo8.Name = "subinc_chi_edu_status_combo8"
-        Me.subinc_chi_edu_status_combo8.Size = New System.Drawing.Size(60, 12)
-        Me.subinc_chi_edu_status_combo8.TabIndex = 4
-        '
-        'subinc_chi_edu_fs_age_label8
-        '
-        Me.subinc_chi_edu_fs_age_label8.AutoSize = True
-        Me.subinc_chi_edu_fs_age_label8.Location = New System.Drawing.Point(183, 8)
-        Me.subinc_chi_edu_fs_age_label8.Name = "subinc_chi_edu_fs_age_label8"
-        Me.subinc_chi_edu_fs_age_label8.Size = New System.Drawing.Size(40, 12)
-        Me.subinc_chi_edu_fs_age_label8.TabIndex = 5
-        '
-        'subinc_chi_edu_age_label8
-        '
-        Me.subinc_chi_edu_age_label8.AutoSize = True
-        Me.subinc_chi_edu_age_label8.Location = New System.Drawing.Point(147, 8)
-        Me.subinc_chi_edu_age_label8.Name = "subinc_chi_edu_age_label8"
-        Me.subinc_chi_edu_age_label8.Size = New System.Drawing.Size(30, 12)
-        Me.subinc_chi_edu_age_label8.TabIndex = 6
-        Me.subinc_chi_edu_age_label8.Text = "年齢"
-        '
-        'subinc_chi_edu_fsno_label8
-        '
-        Me.subinc_chi_edu_fsno_label8.AutoSize = True
-        Me.subinc_chi_edu_fsno_label8.Location = New System.Drawing.Point(5, 8)
-        Me.subinc_chi_edu_fsno_label8.Name = "subinc_chi_edu_fsno_label8"
-        Me.subinc_chi_edu_fsno_label8.Size = New System.Drawing.Size(40, 12)
-        Me.subinc_chi_edu_fsno_label8.TabIndex = 7
-        Me.subinc_chi_edu_fsno_label8.Text = "お子様"
-        '
-        'subinc_chi_edu_fsno_text8
-        '
-        Me.subinc_chi_edu_fsno_text8.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_8BindingSource, "child_edu_fs_no", True))
-        Me.subinc_chi_edu_fsno_text8.Location = New System.Drawing.Point(51, 8)
-        Me.subinc_chi_edu_fsno_text8.Name = "subinc_chi_edu_fsno_text8"
-        Me.subinc_chi_edu_fsno_text8.Size = New System.Drawing.Size(90, 12)
-        Me.subinc_chi_edu_fsno_text8.TabIndex = 8
-        '
-        'subinc_chi_edu_school_val_panel8
-        '
-        Me.subinc_chi_edu_school_val_panel8.Controls.Add(Me.subinc_chi_edu_all_val_label8)
-        Me.subinc_chi_edu_school_val_panel8.Controls.Add(Me.subinc_chi_edu_ele_school_val8)
-        Me.subinc_chi_edu_school_val_panel8.Controls.Add(Me.subinc_chi_edu_mid_school_val8)
-        Me.subinc_chi_edu_school_val_panel8.Controls.Add(Me.subinc_chi_edu_high_school_val8)
-        Me.subinc_chi_edu_school_val_panel8.Controls.Add(Me.subinc_chi_edu_college_school_val8)
-        Me.subinc_chi_edu_school_val_panel8.Controls.Add(Me.subinc_chi_edu_kind_school_val8)
-        Me.subinc_chi_edu_school_val_panel8.Controls.Add(Me.subinc_chi_edu_colleges_val_label8)
-        Me.subinc_chi_edu_school_val_panel8.Controls.Add(Me.subinc_chi_edu_college_val_det_btn8)
-        Me.subinc_chi_edu_school_val_panel8.Controls.Add(Me.subinc_chi_edu_college_val_label8)
-        Me.subinc_chi_edu_school_val_panel8.Controls.Add(Me.subinc_chi_edu_high_val_det_btn8)
-        Me.subinc_chi_edu_school_val_panel8.Controls.Add(Me.subinc_chi_edu_high_val_label8)
-        Me.subinc_chi_edu_school_val_panel8.Controls.Add(Me.subinc_chi_edu_mid_val_det_btn8)
-        Me.subinc_chi_edu_school_val_panel8.Controls.Add(Me.subinc_chi_edu_mid_val_label8)
-        Me.subinc_chi_edu_school_val_panel8.Controls.Add(Me.subinc_chi_edu_ele_val_det_btn8)
-        Me.subinc_chi_edu_school_val_panel8.Controls.Add(Me.subinc_chi_edu_ele_val_label8)
-        Me.subinc_chi_edu_school_val_panel8.Controls.Add(Me.subinc_chi_edu_kind_val_det_btn8)
-        Me.subinc_chi_edu_school_val_panel8.Controls.Add(Me.subinc_chi_edu_kind_val_label8)
-        Me.subinc_chi_edu_school_val_panel8.Controls.Add(Me.subinc_chi_edu_school_val_label8)
-        Me.subinc_chi_edu_school_val_panel8.Controls.Add(Me.subinc_chi_edu_school_test_val_btn8)
-        Me.subinc_chi_edu_school_val_panel8.Location = New System.Drawing.Point(3, 74)
-        Me.subinc_chi_edu_school_val_panel8.Name = "subinc_chi_edu_school_val_panel8"
-        Me.subinc_chi_edu_school_val_panel8.Size = New System.Drawing.Size(845, 46)
-        Me.subinc_chi_edu_school_val_panel8.TabIndex = 9
-        '
-        'subinc_chi_edu_all_val_label8
-        '
-        Me.subinc_chi_edu_all_val_label8.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_8BindingSource, "all_val", True))
-        Me.subinc_chi_edu_all_val_label8.Location = New System.Drawing.Point(3, 17)
-        Me.subinc_chi_edu_all_val_label8.Name = "subinc_chi_edu_all_val_label8"
-        Me.subinc_chi_edu_all_val_label8.Size = New System.Drawing.Size(80, 12)
-        Me.subinc_chi_edu_all_val_label8.TabIndex = 0
-        '
-        'subinc_chi_edu_ele_school_val8
-        '
-        Me.subinc_chi_edu_ele_school_val8.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_8BindingSource, "ele_school_val", True))
-        Me.subinc_chi_edu_ele_school_val8.Location = New System.Drawing.Point(180, 19)
-        Me.subinc_chi_edu_ele_school_val8.Name = "subinc_chi_edu_ele_school_val8"
-        Me.subinc_chi_edu_ele_school_val8.Size = New System.Drawing.Size(58, 19)
-        Me.subinc_chi_edu_ele_school_val8.TabIndex = 1
-        '
-        'subinc_chi_edu_mid_school_val8
-        '
-        Me.subinc_chi_edu_mid_school_val8.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_8BindingSource, "mid_school_val", True))
-        Me.subinc_chi_edu_mid_school_val8.Location = New System.Drawing.Point(290, 19)
-        Me.subinc_chi_edu_mid_school_val8.Name = "subinc_chi_edu_mid_school_val8"
-        Me.subinc_chi_edu_mid_school_val8.Size = New System.Drawing.Size(58, 19)
-        Me.subinc_chi_edu_mid_school_val8.TabIndex = 2
-        '
-        'subinc_chi_edu_high_school_val8
-        '
-        Me.subinc_chi_edu_high_school_val8.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_8BindingSource, "high_school_val", True))
-        Me.subinc_chi_edu_high_school_val8.Location = New System.Drawing.Point(400, 19)
-        Me.subinc_chi_edu_high_school_val8.Name = "subinc_chi_edu_high_school_val8"
-        Me.subinc_chi_edu_high_school_val8.Size = New System.Drawing.Size(58, 19)
-        Me.subinc_chi_edu_high_school_val8.TabIndex = 3
-        '
-        'subinc_chi_edu_college_school_val8
-        '
-        Me.subinc_chi_edu_college_school_val8.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_8BindingSource, "univ_school_val", True))
-        Me.subinc_chi_edu_college_school_val8.Location = New System.Drawing.Point(510, 19)
-        Me.subinc_chi_edu_college_school_val8.Name = "subinc_chi_edu_college_school_val8"
-        Me.subinc_chi_edu_college_school_val8.Size = New System.Drawing.Size(58, 19)
-        Me.subinc_chi_edu_college_school_val8.TabIndex = 4
-        '
-        'subinc_chi_edu_kind_school_val8
-        '
-        Me.subinc_chi_edu_kind_school_val8.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_8BindingSource, "kind_school_val", True))
-        Me.subinc_chi_edu_kind_school_val8.Location = New System.Drawing.Point(70, 19)
-        Me.subinc_chi_edu_kind_school_val8.Name = "subinc_chi_edu_kind_school_val8"
-        Me.subinc_chi_edu_kind_school_val8.Size = New System.Drawing.Size(58, 19)
-        Me.subinc_chi_edu_kind_school_val8.TabIndex = 5
-        '
-        'subinc_chi_edu_colleges_val_label8
-        '
-        Me.subinc_chi_edu_colleges_val_label8.AutoSize = True
-        Me.subinc_chi_edu_colleges_val_label8.Location = New System.Drawing.Point(620, 3)
-        Me.subinc_chi_edu_colleges_val_label8.Name = "subinc_chi_edu_colleges_val_label8"
-        Me.subinc_chi_edu_colleges_val_label8.Size = New System.Drawing.Size(100, 12)
-        Me.subinc_chi_edu_colleges_val_label8.TabIndex = 6
-        Me.subinc_chi_edu_colleges_val_label8.Text = "大学等"
-        '
-        'subinc_chi_edu_college_val_det_btn8
-        '
-        Me.subinc_chi_edu_college_val_det_btn8.Location = New System.Drawing.Point(570, 18)
-        Me.subinc_chi_edu_college_val_det_btn8.Name = "subinc_chi_edu_college_val_det_btn8"
-        Me.subinc_chi_edu_college_val_det_btn8.Size = New System.Drawing.Size(40, 21)
-        Me.subinc_chi_edu_college_val_det_btn8.TabIndex = 7
-        Me.subinc_chi_edu_college_val_det_btn8.Text = "詳細"
-        Me.subinc_chi_edu_college_val_det_btn8.UseVisualStyleBackColor = True
-        '
-        'subinc_chi_edu_college_val_label8
-        '
-        Me.subinc_chi_edu_college_val_label8.AutoSize = True
-        Me.subinc_chi_edu_college_val_label8.Location = New System.Drawing.Point(510, 3)
-        Me.subinc_chi_edu_college_val_label8.Name = "subinc_chi_edu_college_val_label8"
-        Me.subinc_chi_edu_college_val_label8.Size = New System.Drawing.Size(100, 12)
-        Me.subinc_chi_edu_college_val_label8.TabIndex = 8
-        Me.subinc_chi_edu_college_val_label8.Text = "大学"
-        '
-        'subinc_chi_edu_high_val_det_btn8
-        '
-        Me.subinc_chi_edu_high_val_det_btn8.Location = New System.Drawing.Point(460, 18)
-        Me.subinc_chi_edu_high_val_det_btn8.Name = "subinc_chi_edu_high_val_det_btn8"
-        Me.subinc_chi_edu_high_val_det_btn8.Size = New System.Drawing.Size(40, 21)
-        Me.subinc_chi_edu_high_val_det_btn8.TabIndex = 9
-        Me.subinc_chi_edu_high_val_det_btn8.Text = "詳細"
-        Me.subinc_chi_edu_high_val_det_btn8.UseVisualStyleBackColor = True
-        '
-        'subinc_chi_edu_high_val_label8
-        '
-        Me.subinc_chi_edu_high_val_label8.AutoSize = True
-        Me.subinc_chi_edu_high_val_label8.Location = New System.Drawing.Point(400, 3)
-        Me.subinc_chi_edu_high_val_label8.Name = "subinc_chi_edu_high_val_label8"
-        Me.subinc_chi_edu_high_val_label8.Size = New System.Drawing.Size(100, 12)
-        Me.subinc_chi_edu_high_val_label8.TabIndex = 10
-        Me.subinc_chi_edu_high_val_label8.Text = "高校"
-        '
-        'subinc_chi_edu_mid_val_det_btn8
-        '
-        Me.subinc_chi_edu_mid_val_det_btn8.Location = New System.Drawing.Point(350, 18)
-        Me.subinc_chi_edu_mid_val_det_btn8.Name = "subinc_chi_edu_mid_val_det_btn8"
-        Me.subinc_chi_edu_mid_val_det_btn8.Size = New System.Drawing.Size(40, 21)
-        Me.subinc_chi_edu_mid_val_det_btn8.TabIndex = 11
-        Me.subinc_chi_edu_mid_val_det_btn8.Text = "詳細"
-        Me.subinc_chi_edu_mid_val_det_btn8.UseVisualStyleBackColor = True
-        '
-        'subinc_chi_edu_mid_val_label8
-        '
-        Me.subinc_chi_edu_mid_val_label8.AutoSize = True
-        Me.subinc_chi_edu_mid_val_label8.Location = New System.Drawing.Point(290, 3)
-        Me.subinc_chi_edu_mid_val_label8.Name = "subinc_chi_edu_mid_val_label8"
-        Me.subinc_chi_edu_mid_val_label8.Size = New System.Drawing.Size(100, 12)
-        Me.subinc_chi_edu_mid_val_label8.TabIndex = 12
-        Me.subinc_chi_edu_mid_val_label8.Text = "中学校"
-        '
-        'subinc_chi_edu_ele_val_det_btn8
-        '
-        Me.subinc_chi_edu_ele_val_det_btn8.Location = New System.Drawing.Point(240, 18)
-        Me.subinc_chi_edu_ele_val_det_btn8.Name = "subinc_chi_edu_ele_val_det_btn8"
-        Me.subinc_chi_edu_ele_val_det_btn8.Size = New System.Drawing.Size(40, 21)
-        Me.subinc_chi_edu_ele_val_det_btn8.TabIndex = 13
-        Me.subinc_chi_edu_ele_val_det_btn8.Text = "詳細"
-        Me.subinc_chi_edu_ele_val_det_btn8.UseVisualStyleBackColor = True
-        '
-        'subinc_chi_edu_ele_val_label8
-        '
-        Me.subinc_chi_edu_ele_val_label8.AutoSize = True
-        Me.subinc_chi_edu_ele_val_label8.Location = New System.Drawing.Point(180, 3)
-        Me.subinc_chi_edu_ele_val_label8.Name = "subinc_chi_edu_ele_val_label8"
-        Me.subinc_chi_edu_ele_val_label8.Size = New System.Drawing.Size(100, 12)
-        Me.subinc_chi_edu_ele_val_label8.TabIndex = 14
-        Me.subinc_chi_edu_ele_val_label8.Text = "小学校"
-        '
-        'subinc_chi_edu_kind_val_det_btn8
-        '
-        Me.subinc_chi_edu_kind_val_det_btn8.Location = New System.Drawing.Point(130, 18)
-        Me.subinc_chi_edu_kind_val_det_btn8.Name = "subinc_chi_edu_kind_val_det_btn8"
-        Me.subinc_chi_edu_kind_val_det_btn8.Size = New System.Drawing.Size(40, 21)
-        Me.subinc_chi_edu_kind_val_det_btn8.TabIndex = 15
-        Me.subinc_chi_edu_kind_val_det_btn8.Text = "詳細"
-        Me.subinc_chi_edu_kind_val_det_btn8.UseVisualStyleBackColor = True
-        '
-        'subinc_chi_edu_kind_val_label8
-        '
-        Me.subinc_chi_edu_kind_val_label8.AutoSize = True
-        Me.subinc_chi_edu_kind_val_label8.Location = New System.Drawing.Point(70, 3)
-        Me.subinc_chi_edu_kind_val_label8.Name = "subinc_chi_edu_kind_val_label8"
-        Me.subinc_chi_edu_kind_val_label8.Size = New System.Drawing.Size(100, 12)
-        Me.subinc_chi_edu_kind_val_label8.TabIndex = 16
-        Me.subinc_chi_edu_kind_val_label8.Text = "幼稚園"
-        '
-        'subinc_chi_edu_school_val_label8
-        '
-        Me.subinc_chi_edu_school_val_label8.AutoSize = True
-        Me.subinc_chi_edu_school_val_label8.Location = New System.Drawing.Point(5, 24)
-        Me.subinc_chi_edu_school_val_label8.Name = "subinc_chi_edu_school_val_label8"
-        Me.subinc_chi_edu_school_val_label8.Size = New System.Drawing.Size(60, 12)
-        Me.subinc_chi_edu_school_val_label8.TabIndex = 17
-        Me.subinc_chi_edu_school_val_label8.Text = "教育費"
-        '
-        'subinc_chi_edu_school_test_val_btn8
-        '
-        Me.subinc_chi_edu_school_test_val_btn8.Location = New System.Drawing.Point(620, 17)
-        Me.subinc_chi_edu_school_test_val_btn8.Name = "subinc_chi_edu_school_test_val_btn8"
-        Me.subinc_chi_edu_school_test_val_btn8.Size = New System.Drawing.Size(100, 23)
-        Me.subinc_chi_edu_school_test_val_btn8.TabIndex = 18
-        Me.subinc_chi_edu_school_test_val_btn8.Text = "教育費参考資料"
-        Me.subinc_chi_edu_school_test_val_btn8.UseVisualStyleBackColor = True
-        '
-        'subinc_chi_edu_school_type_panel8
-        '
-        Me.subinc_chi_edu_school_type_panel8.Controls.Add(Me.subinc_chi_edu_area_mno8)
-        Me.subinc_chi_edu_school_type_panel8.Controls.Add(Me.subinc_chi_edu_area_label8)
-        Me.subinc_chi_edu_school_type_panel8.Controls.Add(Me.subinc_chi_edu_study_mno8)
-        Me.subinc_chi_edu_school_type_panel8.Controls.Add(Me.subinc_chi_edu_colleges_label8)
-        Me.subinc_chi_edu_school_type_panel8.Controls.Add(Me.subinc_chi_edu_college_mno8)
-        Me.subinc_chi_edu_school_type_panel8.Controls.Add(Me.subinc_chi_edu_high_school_mno8)
-        Me.subinc_chi_edu_school_type_panel8.Controls.Add(Me.subinc_chi_edu_mid_school_mno8)
-        Me.subinc_chi_edu_school_type_panel8.Controls.Add(Me.subinc_chi_edu_ele_school_mno8)
-        Me.subinc_chi_edu_school_type_panel8.Controls.Add(Me.subinc_chi_edu_kind_school_mno8)
-        Me.subinc_chi_edu_school_type_panel8.Controls.Add(Me.subinc_chi_edu_school_type_label8)
-        Me.subinc_chi_edu_school_type_panel8.Controls.Add(Me.subinc_chi_edu_college_label8)
-        Me.subinc_chi_edu_school_type_panel8.Controls.Add(Me.subinc_chi_edu_high_school_label8)
-        Me.subinc_chi_edu_school_type_panel8.Controls.Add(Me.subinc_chi_edu_mid_school_label8)
-        Me.subinc_chi_edu_school_type_panel8.Controls.Add(Me.subinc_chi_edu_ele_school_label8)
-        Me.subinc_chi_edu_school_type_panel8.Controls.Add(Me.subinc_chi_edu_kind_school_label8)
-        Me.subinc_chi_edu_school_type_panel8.Location = New System.Drawing.Point(3, 26)
-        Me.subinc_chi_edu_school_type_panel8.Name = "subinc_chi_edu_school_type_panel8"
-        Me.subinc_chi_edu_school_type_panel8.Size = New System.Drawing.Size(941, 46)
-        Me.subinc_chi_edu_school_type_panel8.TabIndex = 10
-        '
-        'subinc_chi_edu_area_mno8
-        '
-        Me.subinc_chi_edu_area_mno8.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl4_8BindingSource, "area_mno", True))
-        Me.subinc_chi_edu_area_mno8.DataSource = Me.Areamst74BindingSource
-        Me.subinc_chi_edu_area_mno8.DisplayMember = "area_name"
-        Me.subinc_chi_edu_area_mno8.FormattingEnabled = True
-        Me.subinc_chi_edu_area_mno8.Location = New System.Drawing.Point(730, 19)
-        Me.subinc_chi_edu_area_mno8.Name = "subinc_chi_edu_area_mno8"
-        Me.subinc_chi_edu_area_mno8.Size = New System.Drawing.Size(100, 20)
-        Me.subinc_chi_edu_area_mno8.TabIndex = 0
-        Me.subinc_chi_edu_area_mno8.ValueMember = "area_name"
-        '
-        'subinc_chi_edu_area_label8
-        '
-        Me.subinc_chi_edu_area_label8.AutoSize = True
-        Me.subinc_chi_edu_area_label8.Location = New System.Drawing.Point(730, 3)
-        Me.subinc_chi_edu_area_label8.Name = "subinc_chi_edu_area_label8"
-        Me.subinc_chi_edu_area_label8.Size = New System.Drawing.Size(100, 12)
-        Me.subinc_chi_edu_area_label8.TabIndex = 1
-        Me.subinc_chi_edu_area_label8.Text = "住まい"
-        '
-        'subinc_chi_edu_study_mno8
-        '
-        Me.subinc_chi_edu_study_mno8.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl4_8BindingSource, "study_mno", True))
-        Me.subinc_chi_edu_study_mno8.DataSource = Me.Studymst74BindingSource
-        Me.subinc_chi_edu_study_mno8.DisplayMember = "study_name"
-        Me.subinc_chi_edu_study_mno8.FormattingEnabled = True
-        Me.subinc_chi_edu_study_mno8.Location = New System.Drawing.Point(620, 19)
-        Me.subinc_chi_edu_study_mno8.Name = "subinc_chi_edu_study_mno8"
-        Me.subinc_chi_edu_study_mno8.Size = New System.Drawing.Size(100, 20)
-        Me.subinc_chi_edu_study_mno8.TabIndex = 2
-        Me.subinc_chi_edu_study_mno8.ValueMember = "study_name"
-        '
-        'subinc_chi_edu_colleges_label8
-        '
-        Me.subinc_chi_edu_colleges_label8.AutoSize = True
-        Me.subinc_chi_edu_colleges_label8.Location = New System.Drawing.Point(620, 3)
-        Me.subinc_chi_edu_colleges_label8.Name = "subinc_chi_edu_colleges_label8"
-        Me.subinc_chi_edu_colleges_label8.Size = New System.Drawing.Size(100, 12)
-        Me.subinc_chi_edu_colleges_label8.TabIndex = 3
-        Me.subinc_chi_edu_colleges_label8.Text = "学部"
-        '
-        'subinc_chi_edu_college_mno8
-        '
-        Me.subinc_chi_edu_college_mno8.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl4_8BindingSource, "collenge_mno", True))
-        Me.subinc_chi_edu_college_mno8.DataSource = Me.Collengemst74BindingSource
-        Me.subinc_chi_edu_college_mno8.DisplayMember = "collenge_name"
-        Me.subinc_chi_edu_college_mno8.FormattingEnabled = True
-        Me.subinc_chi_edu_college_mno8.Location = New System.Drawing.Point(510, 19)
-        Me.subinc_chi_edu_college_mno8.Name = "subinc_chi_edu_college_mno8"
-        Me.subinc_chi_edu_college_mno8.Size = New System.Drawing.Size(100, 20)
-        Me.subinc_chi_edu_college_mno8.TabIndex = 4
-        Me.subinc_chi_edu_college_mno8.ValueMember = "collenge_name"
-        '
-        'subinc_chi_edu_high_school_mno8
-        '
-        Me.subinc_chi_edu_high_school_mno8.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl4_8BindingSource, "high_school_mno", True))
-        Me.subinc_chi_edu_high_school_mno8.DataSource = Me.Schoolmstsi7BindingSource
-        Me.subinc_chi_edu_high_school_mno8.DisplayMember = "school_name"
-        Me.subinc_chi_edu_high_school_mno8.FormattingEnabled = True
-        Me.subinc_chi_edu_high_school_mno8.Location = New System.Drawing.Point(400, 19)
-        Me.subinc_chi_edu_high_school_mno8.Name = "subinc_chi_edu_high_school_mno8"
-        Me.subinc_chi_edu_high_school_mno8.Size = New System.Drawing.Size(100, 20)
-        Me.subinc_chi_edu_high_school_mno8.TabIndex = 5
-        Me.subinc_chi_edu_high_school_mno8.ValueMember = "school_name"
-        '
-        'subinc_chi_edu_mid_school_mno8
-        '
-        Me.subinc_chi_edu_mid_school_mno8.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl4_8BindingSource, "mid_school_mno", True))
-        Me.subinc_chi_edu_mid_school_mno8.DataSource = Me.Schoolmstsi71BindingSource
-        Me.subinc_chi_edu_mid_school_mno8.DisplayMember = "school_name"
-        Me.subinc_chi_edu_mid_school_mno8.FormattingEnabled = True
-        Me.subinc_chi_edu_mid_school_mno8.Location = New System.Drawing.Point(290, 19)
-        Me.subinc_chi_edu_mid_school_mno8.Name = "subinc_chi_edu_mid_school_mno8"
-        Me.subinc_chi_edu_mid_school_mno8.Size = New System.Drawing.Size(100, 20)
-        Me.subinc_chi_edu_mid_school_mno8.TabIndex = 6
-        Me.subinc_chi_edu_mid_school_mno8.ValueMember = "school_name"
-        '
-        'subinc_chi_edu_ele_school_mno8
-        '
-        Me.subinc_chi_edu_ele_school_mno8.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl4_8BindingSource, "ele_school_mno", True))
-        Me.subinc_chi_edu_ele_school_mno8.DataSource = Me.Schoolmstsi72BindingSource
-        Me.subinc_chi_edu_ele_school_mno8.DisplayMember = "school_name"
-        Me.subinc_chi_edu_ele_school_mno8.FormattingEnabled = True
-        Me.subinc_chi_edu_ele_school_mno8.Location = New System.Drawing.Point(180, 19)
-        Me.subinc_chi_edu_ele_school_mno8.Name = "subinc_chi_edu_ele_school_mno8"
-        Me.subinc_chi_edu_ele_school_mno8.Size = New System.Drawing.Size(100, 20)
-        Me.subinc_chi_edu_ele_school_mno8.TabIndex = 7
-        Me.subinc_chi_edu_ele_school_mno8.ValueMember = "school_name"
-        '
-        'subinc_chi_edu_kind_school_mno8
-        '
-        Me.subinc_chi_edu_kind_school_mno8.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl4_8BindingSource, "kind_school_mno", True))
-        Me.subinc_chi_edu_kind_school_mno8.DataSource = Me.Schoolmstsi73BindingSource
-        Me.subinc_chi_edu_kind_school_mno8.DisplayMember = "school_name"
-        Me.subinc_chi_edu_kind_school_mno8.FormattingEnabled = True
-        Me.subinc_chi_edu_kind_school_mno8.Location = New System.Drawing.Point(70, 19)
-        Me.subinc_chi_edu_kind_school_mno8.Name = "subinc_chi_edu_kind_school_mno8"
-        Me.subinc_chi_edu_kind_school_mno8.Size = New System.Drawing.Size(100, 20)
-        Me.subinc_chi_edu_kind_school_mno8.TabIndex = 8
-        Me.subinc_chi_edu_kind_school_mno8.ValueMember = "school_name"
-        '
-        'subinc_chi_edu_school_type_label8
-        '
-        Me.subinc_chi_edu_school_type_label8.AutoSize = True
-        Me.subinc_chi_edu_school_type_label8.Location = New System.Drawing.Point(5, 24)
-        Me.subinc_chi_edu_school_type_label8.Name = "subinc_chi_edu_school_type_label8"
-        Me.subinc_chi_edu_school_type_label8.Size = New System.Drawing.Size(60, 12)
-        Me.subinc_chi_edu_school_type_label8.TabIndex = 9
-        Me.subinc_chi_edu_school_type_label8.Text = "学校種別"
-        '
-        'subinc_chi_edu_college_label8
-        '
-        Me.subinc_chi_edu_college_label8.AutoSize = True
-        Me.subinc_chi_edu_college_label8.Location = New System.Drawing.Point(510, 3)
-        Me.subinc_chi_edu_college_label8.Name = "subinc_chi_edu_college_label8"
-        Me.subinc_chi_edu_college_label8.Size = New System.Drawing.Size(100, 12)
-        Me.subinc_chi_edu_college_label8.TabIndex = 10
-        Me.subinc_chi_edu_college_label8.Text = "大学"
-        '
-        'subinc_chi_edu_high_school_label8
-        '
-        Me.subinc_chi_edu_high_school_label8.AutoSize = True
-        Me.subinc_chi_edu_high_school_label8.Location = New System.Drawing.Point(400, 3)
-        Me.subinc_chi_edu_high_school_label8.Name = "subinc_chi_edu_high_school_label8"
-        Me.subinc_chi_edu_high_school_label8.Size = New System.Drawing.Size(100, 12)
-        Me.subinc_chi_edu_high_school_label8.TabIndex = 11
-        Me.subinc_chi_edu_high_school_label8.Text = "高校"
-        '
-        'subinc_chi_edu_mid_school_label8
-        '
-        Me.subinc_chi_edu_mid_school_label8.AutoSize = True
-        Me.subinc_chi_edu_mid_school_label8.Location = New System.Drawing.Point(290, 3)
-        Me.subinc_chi_edu_mid_school_label8.Name = "subinc_chi_edu_mid_school_label8"
-        Me.subinc_chi_edu_mid_school_label8.Size = New System.Drawing.Size(100, 12)
-        Me.subinc_chi_edu_mid_school_label8.TabIndex = 12
-        Me.subinc_chi_edu_mid_school_label8.Text = "中学校"
-        '
-        'subinc_chi_edu_ele_school_label8
-        '
-        Me.subinc_chi_edu_ele_school_label8.AutoSize = True
-        Me.subinc_chi_edu_ele_school_label8.Location = New System.Drawing.Point(180, 3)
-        Me.subinc_chi_edu_ele_school_label8.Name = "subinc_chi_edu_ele_school_label8"
-        Me.subinc_chi_edu_ele_school_label8.Size = New System.Drawing.Size(100, 12)
-        Me.subinc_chi_edu_ele_school_label8.TabIndex = 13
-        Me.subinc_chi_edu_ele_school_label8.Text = "小学校"
-        '
-        'subinc_chi_edu_kind_school_label8
-        '
-        Me.subinc_chi_edu_kind_school_label8.AutoSize = True
-        Me.subinc_chi_edu_kind_school_label8.Location = New System.Drawing.Point(70, 3)
-        Me.subinc_chi_edu_kind_school_label8.Name = "subinc_chi_edu_kind_school_label8"
-        Me.subinc_chi_edu_kind_school_label8.Size = New System.Drawing.Size(100, 12)
-        Me.subinc_chi_edu_kind_school_label8.TabIndex = 14
-        Me.subinc_chi_edu_kind_school_label8.Text = "幼稚園"
-        '
-        'subinc_chi_edu_all_val_panel8
-        '
-        Me.subinc_chi_edu_all_val_panel8.Controls.Add(Me.subinc_chi_edu_all_upval_label8)
-        Me.subinc_chi_edu_all_val_panel8.Controls.Add(Me.subinc_chi_edu_all_vals_label8)
-        Me.subinc_chi_edu_all_val_panel8.Location = New System.Drawing.Point(851, 74)
-        Me.subinc_chi_edu_all_val_panel8.Name = "subinc_chi_edu_all_val_panel8"
-        Me.subinc_chi_edu_all_val_panel8.Size = New System.Drawing.Size(91, 46)
-        Me.subinc_chi_edu_all_val_panel8.TabIndex = 11
-        '
-        'subinc_chi_edu_all_upval_label8
-        '
-        Me.subinc_chi_edu_all_upval_label8.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_8BindingSource, "upall_val", True))
-        Me.subinc_chi_edu_all_upval_label8.Location = New System.Drawing.Point(3, 30)
-        Me.subinc_chi_edu_all_upval_label8.Name = "subinc_chi_edu_all_upval_label8"
-        Me.subinc_chi_edu_all_upval_label8.Size = New System.Drawing.Size(80, 12)
-        Me.subinc_chi_edu_all_upval_label8.TabIndex = 0
-        '
-        'subinc_chi_edu_all_vals_label8
-        '
-        Me.subinc_chi_edu_all_vals_label8.AutoSize = True
-        Me.subinc_chi_edu_all_vals_label8.Location = New System.Drawing.Point(3, 3)
-        Me.subinc_chi_edu_all_vals_label8.Name = "subinc_chi_edu_all_vals_label8"
-        Me.subinc_chi_edu_all_vals_label8.Size = New System.Drawing.Size(60, 12)
-        Me.subinc_chi_edu_all_vals_label8.TabIndex = 1
-        Me.subinc_chi_edu_all_vals_label8.Text = "合計金額"
-        '
-        'subinc_chi_edu7
-        '
-        Me.subinc_chi_edu7.Controls.Add(Me.subinc_chi_edu_grade_label7)
-        Me.subinc_chi_edu7.Controls.Add(Me.subinc_chi_edu_year_label7)
-        Me.subinc_chi_edu7.Controls.Add(Me.subinc_chi_edu_year_text7)
-        Me.subinc_chi_edu7.Controls.Add(Me.subinc_chi_edu_status_label7)
-        Me.subinc_chi_edu7.Controls.Add(Me.subinc_chi_edu_status_combo7)
-        Me.subinc_chi_edu7.Controls.Add(Me.subinc_chi_edu_fs_age_label7)
-        Me.subinc_chi_edu7.Controls.Add(Me.subinc_chi_edu_age_label7)
-        Me.subinc_chi_edu7.Controls.Add(Me.subinc_chi_edu_fsno_label7)
-        Me.subinc_chi_edu7.Controls.Add(Me.subinc_chi_edu_fsno_text7)
-        Me.subinc_chi_edu7.Controls.Add(Me.subinc_chi_edu_school_val_panel7)
-        Me.subinc_chi_edu7.Controls.Add(Me.subinc_chi_edu_school_type_panel7)
-        Me.subinc_chi_edu7.Controls.Add(Me.subinc_chi_edu_all_val_panel7)
-        Me.subinc_chi_edu7.Location = New System.Drawing.Point(6, 294)
-        Me.subinc_chi_edu7.Name = "subinc_chi_edu7"
-        Me.subinc_chi_edu7.Size = New System.Drawing.Size(951, 124)
-        Me.subinc_chi_edu7.TabIndex = 4
-        '
-        'subinc_chi_edu_grade_label7
-        '
-        Me.subinc_chi_edu_grade_label7.AutoSize = True
-        Me.subinc_chi_edu_grade_label7.Location = New System.Drawing.Point(413, 8)
-        Me.subinc_chi_edu_grade_label7.Name = "subinc_chi_edu_grade_label7"
-        Me.subinc_chi_edu_grade_label7.Size = New System.Drawing.Size(30, 12)
-        Me.subinc_chi_edu_grade_label7.TabIndex = 0
-        Me.subinc_chi_edu_grade_label7.Text = "年生"
-        '
-        'subinc_chi_edu_year_label7
-        '
-        Me.subinc_chi_edu_year_label7.AutoSize = True
-        Me.subinc_chi_edu_year_label7.Location = New System.Drawing.Point(351, 8)
-        Me.subinc_chi_edu_year_label7.Name = "subinc_chi_edu_year_label7"
-        Me.subinc_chi_edu_year_label7.Size = New System.Drawing.Size(30, 12)
-        Me.subinc_chi_edu_year_label7.TabIndex = 1
-        Me.subinc_chi_edu_year_label7.Text = "学年"
-        '
-        'subinc_chi_edu_year_text7
-        '
-        Me.subinc_chi_edu_year_text7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_7BindingSource, "sch_status_grade", True))
-        Me.subinc_chi_edu_year_text7.Location = New System.Drawing.Point(387, 8)
-        Me.subinc_chi_edu_year_text7.Name = "subinc_chi_edu_year_text7"
-        Me.subinc_chi_edu_year_text7.Size = New System.Drawing.Size(20, 12)
-        Me.subinc_chi_edu_year_text7.TabIndex = 2
-        '
-        'subinc_chi_edu_status_label7
-        '
-        Me.subinc_chi_edu_status_label7.AutoSize = True
-        Me.subinc_chi_edu_status_label7.Location = New System.Drawing.Point(229, 8)
-        Me.subinc_chi_edu_status_label7.Name = "subinc_chi_edu_status_label7"
-        Me.subinc_chi_edu_status_label7.Size = New System.Drawing.Size(50, 12)
-        Me.subinc_chi_edu_status_label7.TabIndex = 3
-        Me.subinc_chi_edu_status_label7.Text = "就学状況"
-        '
-        'subinc_chi_edu_status_combo7
-        '
-        Me.subinc_chi_edu_status_combo7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_7BindingSource, "sch_status_mno", True))
-        Me.subinc_chi_edu_status_combo7.Location = New System.Drawing.Point(285, 8)
-        Me.subinc_chi_edu_status_combo7.Name = "subinc_chi_edu_status_combo7"
-        Me.subinc_chi_edu_status_combo7.Size = New System.Drawing.Size(60, 12)
-        Me.subinc_chi_edu_status_combo7.TabIndex = 4
-        '
-        'subinc_chi_edu_fs_age_label7
-        '
-        Me.subinc_chi_edu_fs_age_label7.AutoSize = True
-        Me.subinc_chi_edu_fs_age_label7.Location = New System.Drawing.Point(183, 8)
-        Me.subinc_chi_edu_fs_age_label7.Name = "subinc_chi_edu_fs_age_label7"
-        Me.subinc_chi_edu_fs_age_label7.Size = New System.Drawing.Size(40, 12)
-        Me.subinc_chi_edu_fs_age_label7.TabIndex = 5
-        '
-        'subinc_chi_edu_age_label7
-        '
-        Me.subinc_chi_edu_age_label7.AutoSize = True
-        Me.subinc_chi_edu_age_label7.Location = New System.Drawing.Point(147, 8)
-        Me.subinc_chi_edu_age_label7.Name = "subinc_chi_edu_age_label7"
-        Me.subinc_chi_edu_age_label7.Size = New System.Drawing.Size(30, 12)
-        Me.subinc_chi_edu_age_label7.TabIndex = 6
-        Me.subinc_chi_edu_age_label7.Text = "年齢"
-        '
-        'subinc_chi_edu_fsno_label7
-        '
-        Me.subinc_chi_edu_fsno_label7.AutoSize = True
-        Me.subinc_chi_edu_fsno_label7.Location = New System.Drawing.Point(5, 8)
-        Me.subinc_chi_edu_fsno_label7.Name = "subinc_chi_edu_fsno_label7"
-        Me.subinc_chi_edu_fsno_label7.Size = New System.Drawing.Size(40, 12)
-        Me.subinc_chi_edu_fsno_label7.TabIndex = 7
-        Me.subinc_chi_edu_fsno_label7.Text = "お子様"
-        '
-        'subinc_chi_edu_fsno_text7
-        '
-        Me.subinc_chi_edu_fsno_text7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_7BindingSource, "child_edu_fs_no", True))
-        Me.subinc_chi_edu_fsno_text7.Location = New System.Drawing.Point(51, 8)
-        Me.subinc_chi_edu_fsno_text7.Name = "subinc_chi_edu_fsno_text7"
-        Me.subinc_chi_edu_fsno_text7.Size = New System.Drawing.Size(90, 12)
-        Me.subinc_chi_edu_fsno_text7.TabIndex = 8
-        '
-        'subinc_chi_edu_school_val_panel7
-        '
-        Me.subinc_chi_edu_school_val_panel7.Controls.Add(Me.subinc_chi_edu_all_val_label7)
-        Me.subinc_chi_edu_school_val_panel7.Controls.Add(Me.subinc_chi_edu_ele_school_val7)
-        Me.subinc_chi_edu_school_val_panel7.Controls.Add(Me.subinc_chi_edu_mid_school_val7)
-        Me.subinc_chi_edu_school_val_panel7.Controls.Add(Me.subinc_chi_edu_high_school_val7)
-        Me.subinc_chi_edu_school_val_panel7.Controls.Add(Me.subinc_chi_edu_college_school_val7)
-        Me.subinc_chi_edu_school_val_panel7.Controls.Add(Me.subinc_chi_edu_kind_school_val7)
-        Me.subinc_chi_edu_school_val_panel7.Controls.Add(Me.subinc_chi_edu_colleges_val_label7)
-        Me.subinc_chi_edu_school_val_panel7.Controls.Add(Me.subinc_chi_edu_college_val_det_btn7)
-        Me.subinc_chi_edu_school_val_panel7.Controls.Add(Me.subinc_chi_edu_college_val_label7)
-        Me.subinc_chi_edu_school_val_panel7.Controls.Add(Me.subinc_chi_edu_high_val_det_btn7)
-        Me.subinc_chi_edu_school_val_panel7.Controls.Add(Me.subinc_chi_edu_high_val_label7)
-        Me.subinc_chi_edu_school_val_panel7.Controls.Add(Me.subinc_chi_edu_mid_val_det_btn7)
-        Me.subinc_chi_edu_school_val_panel7.Controls.Add(Me.subinc_chi_edu_mid_val_label7)
-        Me.subinc_chi_edu_school_val_panel7.Controls.Add(Me.subinc_chi_edu_ele_val_det_btn7)
-        Me.subinc_chi_edu_school_val_panel7.Controls.Add(Me.subinc_chi_edu_ele_val_label7)
-        Me.subinc_chi_edu_school_val_panel7.Controls.Add(Me.subinc_chi_edu_kind_val_det_btn7)
-        Me.subinc_chi_edu_school_val_panel7.Controls.Add(Me.subinc_chi_edu_kind_val_label7)
-        Me.subinc_chi_edu_school_val_panel7.Controls.Add(Me.subinc_chi_edu_school_val_label7)
-        Me.subinc_chi_edu_school_val_panel7.Controls.Add(Me.subinc_chi_edu_school_test_val_btn7)
-        Me.subinc_chi_edu_school_val_panel7.Location = New System.Drawing.Point(3, 74)
-        Me.subinc_chi_edu_school_val_panel7.Name = "subinc_chi_edu_school_val_panel7"
-        Me.subinc_chi_edu_school_val_panel7.Size = New System.Drawing.Size(845, 46)
-        Me.subinc_chi_edu_school_val_panel7.TabIndex = 9
-        '
-        'subinc_chi_edu_all_val_label7
-        '
-        Me.subinc_chi_edu_all_val_label7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_7BindingSource, "all_val", True))
-        Me.subinc_chi_edu_all_val_label7.Location = New System.Drawing.Point(3, 17)
-        Me.subinc_chi_edu_all_val_label7.Name = "subinc_chi_edu_all_val_label7"
-        Me.subinc_chi_edu_all_val_label7.Size = New System.Drawing.Size(80, 12)
-        Me.subinc_chi_edu_all_val_label7.TabIndex = 0
-        '
-        'subinc_chi_edu_ele_school_val7
-        '
-        Me.subinc_chi_edu_ele_school_val7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_7BindingSource, "ele_school_val", True))
-        Me.subinc_chi_edu_ele_school_val7.Location = New System.Drawing.Point(180, 19)
-        Me.subinc_chi_edu_ele_school_val7.Name = "subinc_chi_edu_ele_school_val7"
-        Me.subinc_chi_edu_ele_school_val7.Size = New System.Drawing.Size(58, 19)
-        Me.subinc_chi_edu_ele_school_val7.TabIndex = 1
-        '
-        'subinc_chi_edu_mid_school_val7
-        '
-        Me.subinc_chi_edu_mid_school_val7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_7BindingSource, "mid_school_val", True))
-        Me.subinc_chi_edu_mid_school_val7.Location = New System.Drawing.Point(290, 19)
-        Me.subinc_chi_edu_mid_school_val7.Name = "subinc_chi_edu_mid_school_val7"
-        Me.subinc_chi_edu_mid_school_val7.Size = New System.Drawing.Size(58, 19)
-        Me.subinc_chi_edu_mid_school_val7.TabIndex = 2
-        '
-        'subinc_chi_edu_high_school_val7
-        '
-        Me.subinc_chi_edu_high_school_val7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_7BindingSource, "high_school_val", True))
-        Me.subinc_chi_edu_high_school_val7.Location = New System.Drawing.Point(400, 19)
-        Me.subinc_chi_edu_high_school_val7.Name = "subinc_chi_edu_high_school_val7"
-        Me.subinc_chi_edu_high_school_val7.Size = New System.Drawing.Size(58, 19)
-        Me.subinc_chi_edu_high_school_val7.TabIndex = 3
-        '
-        'subinc_chi_edu_college_school_val7
-        '
-        Me.subinc_chi_edu_college_school_val7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_7BindingSource, "univ_school_val", True))
-        Me.subinc_chi_edu_college_school_val7.Location = New System.Drawing.Point(510, 19)
-        Me.subinc_chi_edu_college_school_val7.Name = "subinc_chi_edu_college_school_val7"
-        Me.subinc_chi_edu_college_school_val7.Size = New System.Drawing.Size(58, 19)
-        Me.subinc_chi_edu_college_school_val7.TabIndex = 4
-        '
-        'subinc_chi_edu_kind_school_val7
-        '
-        Me.subinc_chi_edu_kind_school_val7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_7BindingSource, "kind_school_val", True))
-        Me.subinc_chi_edu_kind_school_val7.Location = New System.Drawing.Point(70, 19)
-        Me.subinc_chi_edu_kind_school_val7.Name = "subinc_chi_edu_kind_school_val7"
-        Me.subinc_chi_edu_kind_school_val7.Size = New System.Drawing.Size(58, 19)
-        Me.subinc_chi_edu_kind_school_val7.TabIndex = 5
-        '
-        'subinc_chi_edu_colleges_val_label7
-        '
-        Me.subinc_chi_edu_colleges_val_label7.AutoSize = True
-        Me.subinc_chi_edu_colleges_val_label7.Location = New System.Drawing.Point(620, 3)
-        Me.subinc_chi_edu_colleges_val_label7.Name = "subinc_chi_edu_colleges_val_label7"
-        Me.subinc_chi_edu_colleges_val_label7.Size = New System.Drawing.Size(100, 12)
-        Me.subinc_chi_edu_colleges_val_label7.TabIndex = 6
-        Me.subinc_chi_edu_colleges_val_label7.Text = "大学等"
-        '
-        'subinc_chi_edu_college_val_det_btn7
-        '
-        Me.subinc_chi_edu_college_val_det_btn7.Location = New System.Drawing.Point(570, 18)
-        Me.subinc_chi_edu_college_val_det_btn7.Name = "subinc_chi_edu_college_val_det_btn7"
-        Me.subinc_chi_edu_college_val_det_btn7.Size = New System.Drawing.Size(40, 21)
-        Me.subinc_chi_edu_college_val_det_btn7.TabIndex = 7
-        Me.subinc_chi_edu_college_val_det_btn7.Text = "詳細"
-        Me.subinc_chi_edu_college_val_det_btn7.UseVisualStyleBackColor = True
-        '
-        'subinc_chi_edu_college_val_label7
-        '
-        Me.subinc_chi_edu_college_val_label7.AutoSize = True
-        Me.subinc_chi_edu_college_val_label7.Location = New System.Drawing.Point(510, 3)
-        Me.subinc_chi_edu_college_val_label7.Name = "subinc_chi_edu_college_val_label7"
-        Me.subinc_chi_edu_college_val_label7.Size = New System.Drawing.Size(100, 12)
-        Me.subinc_chi_edu_college_val_label7.TabIndex = 8
-        Me.subinc_chi_edu_college_val_label7.Text = "大学"
-        '
-        'subinc_chi_edu_high_val_det_btn7
-        '
-        Me.subinc_chi_edu_high_val_det_btn7.Location = New System.Drawing.Point(460, 18)
-        Me.subinc_chi_edu_high_val_det_btn7.Name = "subinc_chi_edu_high_val_det_btn7"
-        Me.subinc_chi_edu_high_val_det_btn7.Size = New System.Drawing.Size(40, 21)
-        Me.subinc_chi_edu_high_val_det_btn7.TabIndex = 9
-        Me.subinc_chi_edu_high_val_det_btn7.Text = "詳細"
-        Me.subinc_chi_edu_high_val_det_btn7.UseVisualStyleBackColor = True
-        '
-        'subinc_chi_edu_high_val_label7
-        '
-        Me.subinc_chi_edu_high_val_label7.AutoSize = True
-        Me.subinc_chi_edu_high_val_label7.Location = New System.Drawing.Point(400, 3)
-        Me.subinc_chi_edu_high_val_label7.Name = "subinc_chi_edu_high_val_label7"
-        Me.subinc_chi_edu_high_val_label7.Size = New System.Drawing.Size(100, 12)
-        Me.subinc_chi_edu_high_val_label7.TabIndex = 10
-        Me.subinc_chi_edu_high_val_label7.Text = "高校"
-        '
-        'subinc_chi_edu_mid_val_det_btn7
-        '
-        Me.subinc_chi_edu_mid_val_det_btn7.Location = New System.Drawing.Point(350, 18)
-        Me.subinc_chi_edu_mid_val_det_btn7.Name = "subinc_chi_edu_mid_val_det_btn7"
-        Me.subinc_chi_edu_mid_val_det_btn7.Size = New System.Drawing.Size(40, 21)
-        Me.subinc_chi_edu_mid_val_det_btn7.TabIndex = 11
-        Me.subinc_chi_edu_mid_val_det_btn7.Text = "詳細"
-        Me.subinc_chi_edu_mid_val_det_btn7.UseVisualStyleBackColor = True
-        '
-        'subinc_chi_edu_mid_val_label7
-        '
-        Me.subinc_chi_edu_mid_val_label7.AutoSize = True
-        Me.subinc_chi_edu_mid_val_label7.Location = New System.Drawing.Point(290, 3)
-        Me.subinc_chi_edu_mid_val_label7.Name = "subinc_chi_edu_mid_val_label7"
-        Me.subinc_chi_edu_mid_val_label7.Size = New System.Drawing.Size(100, 12)
-        Me.subinc_chi_edu_mid_val_label7.TabIndex = 12
-        Me.subinc_chi_edu_mid_val_label7.Text = "中学校"
-        '
-        'subinc_chi_edu_ele_val_det_btn7
-        '
-        Me.subinc_chi_edu_ele_val_det_btn7.Location = New System.Drawing.Point(240, 18)
-        Me.subinc_chi_edu_ele_val_det_btn7.Name = "subinc_chi_edu_ele_val_det_btn7"
-        Me.subinc_chi_edu_ele_val_det_btn7.Size = New System.Drawing.Size(40, 21)
-        Me.subinc_chi_edu_ele_val_det_btn7.TabIndex = 13
-        Me.subinc_chi_edu_ele_val_det_btn7.Text = "詳細"
-        Me.subinc_chi_edu_ele_val_det_btn7.UseVisualStyleBackColor = True
-        '
-        'subinc_chi_edu_ele_val_label7
-        '
-        Me.subinc_chi_edu_ele_val_label7.AutoSize = True
-        Me.subinc_chi_edu_ele_val_label7.Location = New System.Drawing.Point(180, 3)
-        Me.subinc_chi_edu_ele_val_label7.Name = "subinc_chi_edu_ele_val_label7"
-        Me.subinc_chi_edu_ele_val_label7.Size = New System.Drawing.Size(100, 12)
-        Me.subinc_chi_edu_ele_val_label7.TabIndex = 14
-        Me.subinc_chi_edu_ele_val_label7.Text = "小学校"
-        '
-        'subinc_chi_edu_kind_val_det_btn7
-        '
-        Me.subinc_chi_edu_kind_val_det_btn7.Location = New System.Drawing.Point(130, 18)
-        Me.subinc_chi_edu_kind_val_det_btn7.Name = "subinc_chi_edu_kind_val_det_btn7"
-        Me.subinc_chi_edu_kind_val_det_btn7.Size = New System.Drawing.Size(40, 21)
-        Me.subinc_chi_edu_kind_val_det_btn7.TabIndex = 15
-        Me.subinc_chi_edu_kind_val_det_btn7.Text = "詳細"
-        Me.subinc_chi_edu_kind_val_det_btn7.UseVisualStyleBackColor = True
-        '
-        'subinc_chi_edu_kind_val_label7
-        '
-        Me.subinc_chi_edu_kind_val_label7.AutoSize = True
-        Me.subinc_chi_edu_kind_val_label7.Location = New System.Drawing.Point(70, 3)
-        Me.subinc_chi_edu_kind_val_label7.Name = "subinc_chi_edu_kind_val_label7"
-        Me.subinc_chi_edu_kind_val_label7.Size = New System.Drawing.Size(100, 12)
-        Me.subinc_chi_edu_kind_val_label7.TabIndex = 16
-        Me.subinc_chi_edu_kind_val_label7.Text = "幼稚園"
-        '
-        'subinc_chi_edu_school_val_label7
-        '
-        Me.subinc_chi_edu_school_val_label7.AutoSize = True
-        Me.subinc_chi_edu_school_val_label7.Location = New System.Drawing.Point(5, 24)
-        Me.subinc_chi_edu_school_val_label7.Name = "subinc_chi_edu_school_val_label7"
-        Me.subinc_chi_edu_school_val_label7.Size = New System.Drawing.Size(60, 12)
-        Me.subinc_chi_edu_school_val_label7.TabIndex = 17
-        Me.subinc_chi_edu_school_val_label7.Text = "教育費"
-        '
-        'subinc_chi_edu_school_test_val_btn7
-        '
-        Me.subinc_chi_edu_school_test_val_btn7.Location = New System.Drawing.Point(620, 17)
-        Me.subinc_chi_edu_school_test_val_btn7.Name = "subinc_chi_edu_school_test_val_btn7"
-        Me.subinc_chi_edu_school_test_val_btn7.Size = New System.Drawing.Size(100, 23)
-        Me.subinc_chi_edu_school_test_val_btn7.TabIndex = 18
-        Me.subinc_chi_edu_school_test_val_btn7.Text = "教育費参考資料"
-        Me.subinc_chi_edu_school_test_val_btn7.UseVisualStyleBackColor = True
-        '
-        'subinc_chi_edu_school_type_panel7
-        '
-        Me.subinc_chi_edu_school_type_panel7.Controls.Add(Me.subinc_chi_edu_area_mno7)
-        Me.subinc_chi_edu_school_type_panel7.Controls.Add(Me.subinc_chi_edu_area_label7)
-        Me.subinc_chi_edu_school_type_panel7.Controls.Add(Me.subinc_chi_edu_study_mno7)
-        Me.subinc_chi_edu_school_type_panel7.Controls.Add(Me.subinc_chi_edu_colleges_label7)
-        Me.subinc_chi_edu_school_type_panel7.Controls.Add(Me.subinc_chi_edu_college_mno7)
-        Me.subinc_chi_edu_school_type_panel7.Controls.Add(Me.subinc_chi_edu_high_school_mno7)
-        Me.subinc_chi_edu_school_type_panel7.Controls.Add(Me.subinc_chi_edu_mid_school_mno7)
-        Me.subinc_chi_edu_school_type_panel7.Controls.Add(Me.subinc_chi_edu_ele_school_mno7)
-        Me.subinc_chi_edu_school_type_panel7.Controls.Add(Me.subinc_chi_edu_kind_school_mno7)
-        Me.subinc_chi_edu_school_type_panel7.Controls.Add(Me.subinc_chi_edu_school_type_label7)
-        Me.subinc_chi_edu_school_type_panel7.Controls.Add(Me.subinc_chi_edu_college_label7)
-        Me.subinc_chi_edu_school_type_panel7.Controls.Add(Me.subinc_chi_edu_high_school_label7)
-        Me.subinc_chi_edu_school_type_panel7.Controls.Add(Me.subinc_chi_edu_mid_school_label7)
-        Me.subinc_chi_edu_school_type_panel7.Controls.Add(Me.subinc_chi_edu_ele_school_label7)
-        Me.subinc_chi_edu_school_type_panel7.Controls.Add(Me.subinc_chi_edu_kind_school_label7)
-        Me.subinc_chi_edu_school_type_panel7.Location = New System.Drawing.Point(3, 26)
-        Me.subinc_chi_edu_school_type_panel7.Name = "subinc_chi_edu_school_type_panel7"
-        Me.subinc_chi_edu_school_type_panel7.Size = New System.Drawing.Size(941, 46)
-        Me.subinc_chi_edu_school_type_panel7.TabIndex = 10
-        '
-        'subinc_chi_edu_area_mno7
-        '
-        Me.subinc_chi_edu_area_mno7.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl4_7BindingSource, "area_mno", True))
-        Me.subinc_chi_edu_area_mno7.DataSource = Me.Areamst64BindingSource
-        Me.subinc_chi_edu_area_mno7.DisplayMember = "area_name"
-        Me.subinc_chi_edu_area_mno7.FormattingEnabled = True
-        Me.subinc_chi_edu_area_mno7.Location = New System.Drawing.Point(730, 19)
-        Me.subinc_chi_edu_area_mno7.Name = "subinc_chi_edu_area_mno7"
-        Me.subinc_chi_edu_area_mno7.Size = New System.Drawing.Size(100, 20)
-        Me.subinc_chi_edu_area_mno7.TabIndex = 0
-        Me.subinc_chi_edu_area_mno7.ValueMember = "area_name"
-        '
-        'subinc_chi_edu_area_label7
-        '
-        Me.subinc_chi_edu_area_label7.AutoSize = True
-        Me.subinc_chi_edu_area_label7.Location = New System.Drawing.Point(730, 3)
-        Me.subinc_chi_edu_area_label7.Name = "subinc_chi_edu_area_label7"
-        Me.subinc_chi_edu_area_label7.Size = New System.Drawing.Size(100, 12)
-        Me.subinc_chi_edu_area_label7.TabIndex = 1
-        Me.subinc_chi_edu_area_label7.Text = "住まい"
-        '
-        'subinc_chi_edu_study_mno7
-        '
-        Me.subinc_chi_edu_study_mno7.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl4_7BindingSource, "study_mno", True))
-        Me.subinc_chi_edu_study_mno7.DataSource = Me.Studymst64BindingSource
-        Me.subinc_chi_edu_study_mno7.DisplayMember = "study_name"
-        Me.subinc_chi_edu_study_mno7.FormattingEnabled = True
-        Me.subinc_chi_edu_study_mno7.Location = New System.Drawing.Point(620, 19)
-        Me.subinc_chi_edu_study_mno7.Name = "subinc_chi_edu_study_mno7"
-        Me.subinc_chi_edu_study_mno7.Size = New System.Drawing.Size(100, 20)
-        Me.subinc_chi_edu_study_mno7.TabIndex = 2
-        Me.subinc_chi_edu_study_mno7.ValueMember = "study_name"
-        '
-        'subinc_chi_edu_colleges_label7
-        '
-        Me.subinc_chi_edu_colleges_label7.AutoSize = True
-        Me.subinc_chi_edu_colleges_label7.Location = New System.Drawing.Point(620, 3)
-        Me.subinc_chi_edu_colleges_label7.Name = "subinc_chi_edu_colleges_label7"
-        Me.subinc_chi_edu_colleges_label7.Size = New System.Drawing.Size(100, 12)
-        Me.subinc_chi_edu_colleges_label7.TabIndex = 3
-        Me.subinc_chi_edu_colleges_label7.Text = "学部"
-        '
-        'subinc_chi_edu_college_mno7
-        '
-        Me.subinc_chi_edu_college_mno7.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl4_7BindingSource, "collenge_mno", True))
-        Me.subinc_chi_edu_college_mno7.DataSource = Me.Collengemst64BindingSource
-        Me.subinc_chi_edu_college_mno7.DisplayMember = "collenge_name"
-        Me.subinc_chi_edu_college_mno7.FormattingEnabled = True
-        Me.subinc_chi_edu_college_mno7.Location = New System.Drawing.Point(510, 19)
-        Me.subinc_chi_edu_college_mno7.Name = "subinc_chi_edu_college_mno7"
-        Me.subinc_chi_edu_college_mno7.Size = New System.Drawing.Size(100, 20)
-        Me.subinc_chi_edu_college_mno7.TabIndex = 4
-        Me.subinc_chi_edu_college_mno7.ValueMember = "collenge_name"
-        '
-        'subinc_chi_edu_high_school_mno7
-        '
-        Me.subinc_chi_edu_high_school_mno7.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl4_7BindingSource, "high_school_mno", True))
-        Me.subinc_chi_edu_high_school_mno7.DataSource = Me.Schoolmstsi6BindingSource
-        Me.subinc_chi_edu_high_school_mno7.DisplayMember = "school_name"
-        Me.subinc_chi_edu_high_school_mno7.FormattingEnabled = True
-        Me.subinc_chi_edu_high_school_mno7.Location = New System.Drawing.Point(400, 19)
-        Me.subinc_chi_edu_high_school_mno7.Name = "subinc_chi_edu_high_school_mno7"
-        Me.subinc_chi_edu_high_school_mno7.Size = New System.Drawing.Size(100, 20)
-        Me.subinc_chi_edu_high_school_mno7.TabIndex = 5
-        Me.subinc_chi_edu_high_school_mno7.ValueMember = "school_name"
-        '
-        'subinc_chi_edu_mid_school_mno7
-        '
-        Me.subinc_chi_edu_mid_school_mno7.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl4_7BindingSource, "mid_school_mno", True))
-        Me.subinc_chi_edu_mid_school_mno7.DataSource = Me.Schoolmstsi61BindingSource
-        Me.subinc_chi_edu_mid_school_mno7.DisplayMember = "school_name"
-        Me.subinc_chi_edu_mid_school_mno7.FormattingEnabled = True
-        Me.subinc_chi_edu_mid_school_mno7.Location = New System.Drawing.Point(290, 19)
-        Me.subinc_chi_edu_mid_school_mno7.Name = "subinc_chi_edu_mid_school_mno7"
-        Me.subinc_chi_edu_mid_school_mno7.Size = New System.Drawing.Size(100, 20)
-        Me.subinc_chi_edu_mid_school_mno7.TabIndex = 6
-        Me.subinc_chi_edu_mid_school_mno7.ValueMember = "school_name"
-        '
-        'subinc_chi_edu_ele_school_mno7
-        '
-        Me.subinc_chi_edu_ele_school_mno7.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl4_7BindingSource, "ele_school_mno", True))
-        Me.subinc_chi_edu_ele_school_mno7.DataSource = Me.Schoolmstsi62BindingSource
-        Me.subinc_chi_edu_ele_school_mno7.DisplayMember = "school_name"
-        Me.subinc_chi_edu_ele_school_mno7.FormattingEnabled = True
-        Me.subinc_chi_edu_ele_school_mno7.Location = New System.Drawing.Point(180, 19)
-        Me.subinc_chi_edu_ele_school_mno7.Name = "subinc_chi_edu_ele_school_mno7"
-        Me.subinc_chi_edu_ele_school_mno7.Size = New System.Drawing.Size(100, 20)
-        Me.subinc_chi_edu_ele_school_mno7.TabIndex = 7
-        Me.subinc_chi_edu_ele_school_mno7.ValueMember = "school_name"
-        '
-        'subinc_chi_edu_kind_school_mno7
-        '
-        Me.subinc_chi_edu_kind_school_mno7.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl4_7BindingSource, "kind_school_mno", True))
-        Me.subinc_chi_edu_kind_school_mno7.DataSource = Me.Schoolmstsi63BindingSource
-        Me.subinc_chi_edu_kind_school_mno7.DisplayMember = "school_name"
-        Me.subinc_chi_edu_kind_school_mno7.FormattingEnabled = True
-        Me.subinc_chi_edu_kind_school_mno7.Location = New System.Drawing.Point(70, 19)
-        Me.subinc_chi_edu_kind_school_mno7.Name = "subinc_chi_edu_kind_school_mno7"
-        Me.subinc_chi_edu_kind_school_mno7.Size = New System.Drawing.Size(100, 20)
-        Me.subinc_chi_edu_kind_school_mno7.TabIndex = 8
-        Me.subinc_chi_edu_kind_school_mno7.ValueMember = "school_name"
-        '
-        'subinc_chi_edu_school_type_label7
-        '
-        Me.subinc_chi_edu_school_type_label7.AutoSize = True
-        Me.subinc_chi_edu_school_type_label7.Location = New System.Drawing.Point(5, 24)
-        Me.subinc_chi_edu_school_type_label7.Name = "subinc_chi_edu_school_type_label7"
-        Me.subinc_chi_edu_school_type_label7.Size = New System.Drawing.Size(60, 12)
-        Me.subinc_chi_edu_school_type_label7.TabIndex = 9
-        Me.subinc_chi_edu_school_type_label7.Text = "学校種別"
-        '
-        'subinc_chi_edu_college_label7
-        '
-        Me.subinc_chi_edu_college_label7.AutoSize = True
-        Me.subinc_chi_edu_college_label7.Location = New System.Drawing.Point(510, 3)
-        Me.subinc_chi_edu_college_label7.Name = "subinc_chi_edu_college_label7"
-        Me.subinc_chi_edu_college_label7.Size = New System.Drawing.Size(100, 12)
-        Me.subinc_chi_edu_college_label7.TabIndex = 10
-        Me.subinc_chi_edu_college_label7.Text = "大学"
-        '
-        'subinc_chi_edu_high_school_label7
-        '
-        Me.subinc_chi_edu_high_school_label7.AutoSize = True
-        Me.subinc_chi_edu_high_school_label7.Location = New System.Drawing.Point(400, 3)
-        Me.subinc_chi_edu_high_school_label7.Name = "subinc_chi_edu_high_school_label7"
-        Me.subinc_chi_edu_high_school_label7.Size = New System.Drawing.Size(100, 12)
-        Me.subinc_chi_edu_high_school_label7.TabIndex = 11
-        Me.subinc_chi_edu_high_school_label7.Text = "高校"
-        '
-        'subinc_chi_edu_mid_school_label7
-        '
-        Me.subinc_chi_edu_mid_school_label7.AutoSize = True
-        Me.subinc_chi_edu_mid_school_label7.Location = New System.Drawing.Point(290, 3)
-        Me.subinc_chi_edu_mid_school_label7.Name = "subinc_chi_edu_mid_school_label7"
-        Me.subinc_chi_edu_mid_school_label7.Size = New System.Drawing.Size(100, 12)
-        Me.subinc_chi_edu_mid_school_label7.TabIndex = 12
-        Me.subinc_chi_edu_mid_school_label7.Text = "中学校"
-        '
-        'subinc_chi_edu_ele_school_label7
-        '
-        Me.subinc_chi_edu_ele_school_label7.AutoSize = True
-        Me.subinc_chi_edu_ele_school_label7.Location = New System.Drawing.Point(180, 3)
-        Me.subinc_chi_edu_ele_school_label7.Name = "subinc_chi_edu_ele_school_label7"
-        Me.subinc_chi_edu_ele_school_label7.Size = New System.Drawing.Size(100, 12)
-        Me.subinc_chi_edu_ele_school_label7.TabIndex = 13
-        Me.subinc_chi_edu_ele_school_label7.Text = "小学校"
-        '
-        'subinc_chi_edu_kind_school_label7
-        '
-        Me.subinc_chi_edu_kind_school_label7.AutoSize = True
-        Me.subinc_chi_edu_kind_school_label7.Location = New System.Drawing.Point(70, 3)
-        Me.subinc_chi_edu_kind_school_label7.Name = "subinc_chi_edu_kind_school_label7"
-        Me.subinc_chi_edu_kind_school_label7.Size = New System.Drawing.Size(100, 12)
-        Me.subinc_chi_edu_kind_school_label7.TabIndex = 14
-        Me.subinc_chi_edu_kind_school_label7.Text = "幼稚園"
-        '
-        'subinc_chi_edu_all_val_panel7
-        '
-        Me.subinc_chi_edu_all_val_panel7.Controls.Add(Me.subinc_chi_edu_all_upval_label7)
-        Me.subinc_chi_edu_all_val_panel7.Controls.Add(Me.subinc_chi_edu_all_vals_label7)
-        Me.subinc_chi_edu_all_val_panel7.Location = New System.Drawing.Point(851, 74)
-        Me.subinc_chi_edu_all_val_panel7.Name = "subinc_chi_edu_all_val_panel7"
-        Me.subinc_chi_edu_all_val_panel7.Size = New System.Drawing.Size(91, 46)
-        Me.subinc_chi_edu_all_val_panel7.TabIndex = 11
-        '
-        'subinc_chi_edu_all_upval_label7
-        '
-        Me.subinc_chi_edu_all_upval_label7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_7BindingSource, "upall_val", True))
-        Me.subinc_chi_edu_all_upval_label7.Location = New System.Drawing.Point(3, 30)
-        Me.subinc_chi_edu_all_upval_label7.Name = "subinc_chi_edu_all_upval_label7"
-        Me.subinc_chi_edu_all_upval_label7.Size = New System.Drawing.Size(80, 12)
-        Me.subinc_chi_edu_all_upval_label7.TabIndex = 0
-        '
-        'subinc_chi_edu_all_vals_label7
-        '
-        Me.subinc_chi_edu_all_vals_label7.AutoSize = True
-        Me.subinc_chi_edu_all_vals_label7.Location = New System.Drawing.Point(3, 3)
-        Me.subinc_chi_edu_all_vals_label7.Name = "subinc_chi_edu_all_vals_label7"
-        Me.subinc_chi_edu_all_vals_label7.Size = New System.Drawing.Size(60, 12)
-        Me.subinc_chi_edu_all_vals_label7.TabIndex = 1
-        Me.subinc_chi_edu_all_vals_label7.Text = "合計金額"
+        Me.subinc_chi_edu_all_upval_label5.TabIndex = 2
         '
         'subinc_chi_edu6
         '
@@ -6639,10 +7807,11 @@ Partial Class Form1
         Me.subinc_chi_edu6.Controls.Add(Me.subinc_chi_edu_school_val_panel6)
         Me.subinc_chi_edu6.Controls.Add(Me.subinc_chi_edu_school_type_panel6)
         Me.subinc_chi_edu6.Controls.Add(Me.subinc_chi_edu_all_val_panel6)
-        Me.subinc_chi_edu6.Location = New System.Drawing.Point(6, 422)
+        Me.subinc_chi_edu6.Dock = System.Windows.Forms.DockStyle.Top
+        Me.subinc_chi_edu6.Location = New System.Drawing.Point(6, 678)
         Me.subinc_chi_edu6.Name = "subinc_chi_edu6"
         Me.subinc_chi_edu6.Size = New System.Drawing.Size(951, 124)
-        Me.subinc_chi_edu6.TabIndex = 5
+        Me.subinc_chi_edu6.TabIndex = 7
         '
         'subinc_chi_edu_grade_label6
         '
@@ -6739,7 +7908,6 @@ Partial Class Form1
         Me.subinc_chi_edu_school_val_panel6.Controls.Add(Me.subinc_chi_edu_kind_val_det_btn6)
         Me.subinc_chi_edu_school_val_panel6.Controls.Add(Me.subinc_chi_edu_kind_val_label6)
         Me.subinc_chi_edu_school_val_panel6.Controls.Add(Me.subinc_chi_edu_school_val_label6)
-        Me.subinc_chi_edu_school_val_panel6.Controls.Add(Me.subinc_chi_edu_all_val_label6)
         Me.subinc_chi_edu_school_val_panel6.Controls.Add(Me.subinc_chi_edu_ele_school_val6)
         Me.subinc_chi_edu_school_val_panel6.Controls.Add(Me.subinc_chi_edu_school_test_val_btn6)
         Me.subinc_chi_edu_school_val_panel6.Location = New System.Drawing.Point(3, 74)
@@ -6887,28 +8055,20 @@ Partial Class Form1
         Me.subinc_chi_edu_school_val_label6.TabIndex = 15
         Me.subinc_chi_edu_school_val_label6.Text = "教育費"
         '
-        'subinc_chi_edu_all_val_label6
-        '
-        Me.subinc_chi_edu_all_val_label6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_6BindingSource, "all_val", True))
-        Me.subinc_chi_edu_all_val_label6.Location = New System.Drawing.Point(3, 17)
-        Me.subinc_chi_edu_all_val_label6.Name = "subinc_chi_edu_all_val_label6"
-        Me.subinc_chi_edu_all_val_label6.Size = New System.Drawing.Size(80, 12)
-        Me.subinc_chi_edu_all_val_label6.TabIndex = 16
-        '
         'subinc_chi_edu_ele_school_val6
         '
         Me.subinc_chi_edu_ele_school_val6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_6BindingSource, "ele_school_val", True))
         Me.subinc_chi_edu_ele_school_val6.Location = New System.Drawing.Point(180, 19)
         Me.subinc_chi_edu_ele_school_val6.Name = "subinc_chi_edu_ele_school_val6"
         Me.subinc_chi_edu_ele_school_val6.Size = New System.Drawing.Size(58, 19)
-        Me.subinc_chi_edu_ele_school_val6.TabIndex = 17
+        Me.subinc_chi_edu_ele_school_val6.TabIndex = 16
         '
         'subinc_chi_edu_school_test_val_btn6
         '
         Me.subinc_chi_edu_school_test_val_btn6.Location = New System.Drawing.Point(620, 17)
         Me.subinc_chi_edu_school_test_val_btn6.Name = "subinc_chi_edu_school_test_val_btn6"
         Me.subinc_chi_edu_school_test_val_btn6.Size = New System.Drawing.Size(100, 23)
-        Me.subinc_chi_edu_school_test_val_btn6.TabIndex = 18
+        Me.subinc_chi_edu_school_test_val_btn6.TabIndex = 17
         Me.subinc_chi_edu_school_test_val_btn6.Text = "教育費参考資料"
         Me.subinc_chi_edu_school_test_val_btn6.UseVisualStyleBackColor = True
         '
@@ -7093,6 +8253,7 @@ Partial Class Form1
         'subinc_chi_edu_all_val_panel6
         '
         Me.subinc_chi_edu_all_val_panel6.Controls.Add(Me.subinc_chi_edu_all_vals_label6)
+        Me.subinc_chi_edu_all_val_panel6.Controls.Add(Me.subinc_chi_edu_all_val_label6)
         Me.subinc_chi_edu_all_val_panel6.Controls.Add(Me.subinc_chi_edu_all_upval_label6)
         Me.subinc_chi_edu_all_val_panel6.Location = New System.Drawing.Point(851, 74)
         Me.subinc_chi_edu_all_val_panel6.Name = "subinc_chi_edu_all_val_panel6"
@@ -7108,1982 +8269,1011 @@ Partial Class Form1
         Me.subinc_chi_edu_all_vals_label6.TabIndex = 0
         Me.subinc_chi_edu_all_vals_label6.Text = "合計金額"
         '
+        'subinc_chi_edu_all_val_label6
+        '
+        Me.subinc_chi_edu_all_val_label6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_6BindingSource, "all_val", True))
+        Me.subinc_chi_edu_all_val_label6.Location = New System.Drawing.Point(3, 17)
+        Me.subinc_chi_edu_all_val_label6.Name = "subinc_chi_edu_all_val_label6"
+        Me.subinc_chi_edu_all_val_label6.Size = New System.Drawing.Size(80, 12)
+        Me.subinc_chi_edu_all_val_label6.TabIndex = 1
+        '
         'subinc_chi_edu_all_upval_label6
         '
         Me.subinc_chi_edu_all_upval_label6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_6BindingSource, "upall_val", True))
         Me.subinc_chi_edu_all_upval_label6.Location = New System.Drawing.Point(3, 30)
         Me.subinc_chi_edu_all_upval_label6.Name = "subinc_chi_edu_all_upval_label6"
         Me.subinc_chi_edu_all_upval_label6.Size = New System.Drawing.Size(80, 12)
-        Me.subinc_chi_edu_all_upval_label6.TabIndex = 1
-        '
-        'subinc_chi_edu4
-        '
-        Me.subinc_chi_edu4.Controls.Add(Me.subinc_chi_edu_grade_label4)
-        Me.subinc_chi_edu4.Controls.Add(Me.subinc_chi_edu_year_label4)
-        Me.subinc_chi_edu4.Controls.Add(Me.subinc_chi_edu_year_text4)
-        Me.subinc_chi_edu4.Controls.Add(Me.subinc_chi_edu_status_label4)
-        Me.subinc_chi_edu4.Controls.Add(Me.subinc_chi_edu_status_combo4)
-        Me.subinc_chi_edu4.Controls.Add(Me.subinc_chi_edu_fs_age_label4)
-        Me.subinc_chi_edu4.Controls.Add(Me.subinc_chi_edu_age_label4)
-        Me.subinc_chi_edu4.Controls.Add(Me.subinc_chi_edu_fsno_label4)
-        Me.subinc_chi_edu4.Controls.Add(Me.subinc_chi_edu_fsno_text4)
-        Me.subinc_chi_edu4.Controls.Add(Me.subinc_chi_edu_school_val_panel4)
-        Me.subinc_chi_edu4.Controls.Add(Me.subinc_chi_edu_school_type_panel4)
-        Me.subinc_chi_edu4.Controls.Add(Me.subinc_chi_edu_all_val_panel4)
-        Me.subinc_chi_edu4.Location = New System.Drawing.Point(6, 550)
-        Me.subinc_chi_edu4.Name = "subinc_chi_edu4"
-        Me.subinc_chi_edu4.Size = New System.Drawing.Size(951, 124)
-        Me.subinc_chi_edu4.TabIndex = 6
-        '
-        'subinc_chi_edu_grade_label4
-        '
-        Me.subinc_chi_edu_grade_label4.AutoSize = True
-        Me.subinc_chi_edu_grade_label4.Location = New System.Drawing.Point(413, 8)
-        Me.subinc_chi_edu_grade_label4.Name = "subinc_chi_edu_grade_label4"
-        Me.subinc_chi_edu_grade_label4.Size = New System.Drawing.Size(30, 12)
-        Me.subinc_chi_edu_grade_label4.TabIndex = 0
-        Me.subinc_chi_edu_grade_label4.Text = "年生"
-        '
-        'subinc_chi_edu_year_label4
-        '
-        Me.subinc_chi_edu_year_label4.AutoSize = True
-        Me.subinc_chi_edu_year_label4.Location = New System.Drawing.Point(351, 8)
-        Me.subinc_chi_edu_year_label4.Name = "subinc_chi_edu_year_label4"
-        Me.subinc_chi_edu_year_label4.Size = New System.Drawing.Size(30, 12)
-        Me.subinc_chi_edu_year_label4.TabIndex = 1
-        Me.subinc_chi_edu_year_label4.Text = "学年"
-        '
-        'subinc_chi_edu_year_text4
-        '
-        Me.subinc_chi_edu_year_text4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_4BindingSource, "sch_status_grade", True))
-        Me.subinc_chi_edu_year_text4.Location = New System.Drawing.Point(387, 8)
-        Me.subinc_chi_edu_year_text4.Name = "subinc_chi_edu_year_text4"
-        Me.subinc_chi_edu_year_text4.Size = New System.Drawing.Size(20, 12)
-        Me.subinc_chi_edu_year_text4.TabIndex = 2
-        '
-        'subinc_chi_edu_status_label4
-        '
-        Me.subinc_chi_edu_status_label4.AutoSize = True
-        Me.subinc_chi_edu_status_label4.Location = New System.Drawing.Point(229, 8)
-        Me.subinc_chi_edu_status_label4.Name = "subinc_chi_edu_status_label4"
-        Me.subinc_chi_edu_status_label4.Size = New System.Drawing.Size(50, 12)
-        Me.subinc_chi_edu_status_label4.TabIndex = 3
-        Me.subinc_chi_edu_status_label4.Text = "就学状況"
-        '
-        'subinc_chi_edu_status_combo4
-        '
-        Me.subinc_chi_edu_status_combo4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_4BindingSource, "sch_status_mno", True))
-        Me.subinc_chi_edu_status_combo4.Location = New System.Drawing.Point(285, 8)
-        Me.subinc_chi_edu_status_combo4.Name = "subinc_chi_edu_status_combo4"
-        Me.subinc_chi_edu_status_combo4.Size = New System.Drawing.Size(60, 12)
-        Me.subinc_chi_edu_status_combo4.TabIndex = 4
-        '
-        'subinc_chi_edu_fs_age_label4
-        '
-        Me.subinc_chi_edu_fs_age_label4.AutoSize = True
-        Me.subinc_chi_edu_fs_age_label4.Location = New System.Drawing.Point(183, 8)
-        Me.subinc_chi_edu_fs_age_label4.Name = "subinc_chi_edu_fs_age_label4"
-        Me.subinc_chi_edu_fs_age_label4.Size = New System.Drawing.Size(40, 12)
-        Me.subinc_chi_edu_fs_age_label4.TabIndex = 5
-        '
-        'subinc_chi_edu_age_label4
-        '
-        Me.subinc_chi_edu_age_label4.AutoSize = True
-        Me.subinc_chi_edu_age_label4.Location = New System.Drawing.Point(147, 8)
-        Me.subinc_chi_edu_age_label4.Name = "subinc_chi_edu_age_label4"
-        Me.subinc_chi_edu_age_label4.Size = New System.Drawing.Size(30, 12)
-        Me.subinc_chi_edu_age_label4.TabIndex = 6
-        Me.subinc_chi_edu_age_label4.Text = "年齢"
-        '
-        'subinc_chi_edu_fsno_label4
-        '
-        Me.subinc_chi_edu_fsno_label4.AutoSize = True
-        Me.subinc_chi_edu_fsno_label4.Location = New System.Drawing.Point(5, 8)
-        Me.subinc_chi_edu_fsno_label4.Name = "subinc_chi_edu_fsno_label4"
-        Me.subinc_chi_edu_fsno_label4.Size = New System.Drawing.Size(40, 12)
-        Me.subinc_chi_edu_fsno_label4.TabIndex = 7
-        Me.subinc_chi_edu_fsno_label4.Text = "お子様"
-        '
-        'subinc_chi_edu_fsno_text4
-        '
-        Me.subinc_chi_edu_fsno_text4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_4BindingSource, "child_edu_fs_no", True))
-        Me.subinc_chi_edu_fsno_text4.Location = New System.Drawing.Point(51, 8)
-        Me.subinc_chi_edu_fsno_text4.Name = "subinc_chi_edu_fsno_text4"
-        Me.subinc_chi_edu_fsno_text4.Size = New System.Drawing.Size(90, 12)
-        Me.subinc_chi_edu_fsno_text4.TabIndex = 8
-        '
-        'subinc_chi_edu_school_val_panel4
-        '
-        Me.subinc_chi_edu_school_val_panel4.Controls.Add(Me.subinc_chi_edu_all_val_label4)
-        Me.subinc_chi_edu_school_val_panel4.Controls.Add(Me.subinc_chi_edu_ele_school_val4)
-        Me.subinc_chi_edu_school_val_panel4.Controls.Add(Me.subinc_chi_edu_mid_school_val4)
-        Me.subinc_chi_edu_school_val_panel4.Controls.Add(Me.subinc_chi_edu_high_school_val4)
-        Me.subinc_chi_edu_school_val_panel4.Controls.Add(Me.subinc_chi_edu_college_school_val4)
-        Me.subinc_chi_edu_school_val_panel4.Controls.Add(Me.subinc_chi_edu_kind_school_val4)
-        Me.subinc_chi_edu_school_val_panel4.Controls.Add(Me.subinc_chi_edu_colleges_val_label4)
-        Me.subinc_chi_edu_school_val_panel4.Controls.Add(Me.subinc_chi_edu_college_val_det_btn4)
-        Me.subinc_chi_edu_school_val_panel4.Controls.Add(Me.subinc_chi_edu_college_val_label4)
-        Me.subinc_chi_edu_school_val_panel4.Controls.Add(Me.subinc_chi_edu_high_val_det_btn4)
-        Me.subinc_chi_edu_school_val_panel4.Controls.Add(Me.subinc_chi_edu_high_val_label4)
-        Me.subinc_chi_edu_school_val_panel4.Controls.Add(Me.subinc_chi_edu_mid_val_det_btn4)
-        Me.subinc_chi_edu_school_val_panel4.Controls.Add(Me.subinc_chi_edu_mid_val_label4)
-        Me.subinc_chi_edu_school_val_panel4.Controls.Add(Me.subinc_chi_edu_ele_val_det_btn4)
-        Me.subinc_chi_edu_school_val_panel4.Controls.Add(Me.subinc_chi_edu_ele_val_label4)
-        Me.subinc_chi_edu_school_val_panel4.Controls.Add(Me.subinc_chi_edu_kind_val_det_btn4)
-        Me.subinc_chi_edu_school_val_panel4.Controls.Add(Me.subinc_chi_edu_kind_val_label4)
-        Me.subinc_chi_edu_school_val_panel4.Controls.Add(Me.subinc_chi_edu_school_val_label4)
-        Me.subinc_chi_edu_school_val_panel4.Controls.Add(Me.subinc_chi_edu_school_test_val_btn4)
-        Me.subinc_chi_edu_school_val_panel4.Location = New System.Drawing.Point(3, 74)
-        Me.subinc_chi_edu_school_val_panel4.Name = "subinc_chi_edu_school_val_panel4"
-        Me.subinc_chi_edu_school_val_panel4.Size = New System.Drawing.Size(845, 46)
-        Me.subinc_chi_edu_school_val_panel4.TabIndex = 9
-        '
-        'subinc_chi_edu_all_val_label4
-        '
-        Me.subinc_chi_edu_all_val_label4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_4BindingSource, "all_val", True))
-        Me.subinc_chi_edu_all_val_label4.Location = New System.Drawing.Point(3, 17)
-        Me.subinc_chi_edu_all_val_label4.Name = "subinc_chi_edu_all_val_label4"
-        Me.subinc_chi_edu_all_val_label4.Size = New System.Drawing.Size(80, 12)
-        Me.subinc_chi_edu_all_val_label4.TabIndex = 0
-        '
-        'subinc_chi_edu_ele_school_val4
-        '
-        Me.subinc_chi_edu_ele_school_val4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_4BindingSource, "ele_school_val", True))
-        Me.subinc_chi_edu_ele_school_val4.Location = New System.Drawing.Point(180, 19)
-        Me.subinc_chi_edu_ele_school_val4.Name = "subinc_chi_edu_ele_school_val4"
-        Me.subinc_chi_edu_ele_school_val4.Size = New System.Drawing.Size(58, 19)
-        Me.subinc_chi_edu_ele_school_val4.TabIndex = 1
-        '
-        'subinc_chi_edu_mid_school_val4
-        '
-        Me.subinc_chi_edu_mid_school_val4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_4BindingSource, "mid_school_val", True))
-        Me.subinc_chi_edu_mid_school_val4.Location = New System.Drawing.Point(290, 19)
-        Me.subinc_chi_edu_mid_school_val4.Name = "subinc_chi_edu_mid_school_val4"
-        Me.subinc_chi_edu_mid_school_val4.Size = New System.Drawing.Size(58, 19)
-        Me.subinc_chi_edu_mid_school_val4.TabIndex = 2
-        '
-        'subinc_chi_edu_high_school_val4
-        '
-        Me.subinc_chi_edu_high_school_val4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_4BindingSource, "high_school_val", True))
-        Me.subinc_chi_edu_high_school_val4.Location = New System.Drawing.Point(400, 19)
-        Me.subinc_chi_edu_high_school_val4.Name = "subinc_chi_edu_high_school_val4"
-        Me.subinc_chi_edu_high_school_val4.Size = New System.Drawing.Size(58, 19)
-        Me.subinc_chi_edu_high_school_val4.TabIndex = 3
-        '
-        'subinc_chi_edu_college_school_val4
-        '
-        Me.subinc_chi_edu_college_school_val4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_4BindingSource, "univ_school_val", True))
-        Me.subinc_chi_edu_college_school_val4.Location = New System.Drawing.Point(510, 19)
-        Me.subinc_chi_edu_college_school_val4.Name = "subinc_chi_edu_college_school_val4"
-        Me.subinc_chi_edu_college_school_val4.Size = New System.Drawing.Size(58, 19)
-        Me.subinc_chi_edu_college_school_val4.TabIndex = 4
-        '
-        'subinc_chi_edu_kind_school_val4
-        '
-        Me.subinc_chi_edu_kind_school_val4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_4BindingSource, "kind_school_val", True))
-        Me.subinc_chi_edu_kind_school_val4.Location = New System.Drawing.Point(70, 19)
-        Me.subinc_chi_edu_kind_school_val4.Name = "subinc_chi_edu_kind_school_val4"
-        Me.subinc_chi_edu_kind_school_val4.Size = New System.Drawing.Size(58, 19)
-        Me.subinc_chi_edu_kind_school_val4.TabIndex = 5
-        '
-        'subinc_chi_edu_colleges_val_label4
-        '
-        Me.subinc_chi_edu_colleges_val_label4.AutoSize = True
-        Me.subinc_chi_edu_colleges_val_label4.Location = New System.Drawing.Point(620, 3)
-        Me.subinc_chi_edu_colleges_val_label4.Name = "subinc_chi_edu_colleges_val_label4"
-        Me.subinc_chi_edu_colleges_val_label4.Size = New System.Drawing.Size(100, 12)
-        Me.subinc_chi_edu_colleges_val_label4.TabIndex = 6
-        Me.subinc_chi_edu_colleges_val_label4.Text = "大学等"
-        '
-        'subinc_chi_edu_college_val_det_btn4
-        '
-        Me.subinc_chi_edu_college_val_det_btn4.Location = New System.Drawing.Point(570, 18)
-        Me.subinc_chi_edu_college_val_det_btn4.Name = "subinc_chi_edu_college_val_det_btn4"
-        Me.subinc_chi_edu_college_val_det_btn4.Size = New System.Drawing.Size(40, 21)
-        Me.subinc_chi_edu_college_val_det_btn4.TabIndex = 7
-        Me.subinc_chi_edu_college_val_det_btn4.Text = "詳細"
-        Me.subinc_chi_edu_college_val_det_btn4.UseVisualStyleBackColor = True
-        '
-        'subinc_chi_edu_college_val_label4
-        '
-        Me.subinc_chi_edu_college_val_label4.AutoSize = True
-        Me.subinc_chi_edu_college_val_label4.Location = New System.Drawing.Point(510, 3)
-        Me.subinc_chi_edu_college_val_label4.Name = "subinc_chi_edu_college_val_label4"
-        Me.subinc_chi_edu_college_val_label4.Size = New System.Drawing.Size(100, 12)
-        Me.subinc_chi_edu_college_val_label4.TabIndex = 8
-        Me.subinc_chi_edu_college_val_label4.Text = "大学"
-        '
-        'subinc_chi_edu_high_val_det_btn4
-        '
-        Me.subinc_chi_edu_high_val_det_btn4.Location = New System.Drawing.Point(460, 18)
-        Me.subinc_chi_edu_high_val_det_btn4.Name = "subinc_chi_edu_high_val_det_btn4"
-        Me.subinc_chi_edu_high_val_det_btn4.Size = New System.Drawing.Size(40, 21)
-        Me.subinc_chi_edu_high_val_det_btn4.TabIndex = 9
-        Me.subinc_chi_edu_high_val_det_btn4.Text = "詳細"
-        Me.subinc_chi_edu_high_val_det_btn4.UseVisualStyleBackColor = True
-        '
-        'subinc_chi_edu_high_val_label4
-        '
-        Me.subinc_chi_edu_high_val_label4.AutoSize = True
-        Me.subinc_chi_edu_high_val_label4.Location = New System.Drawing.Point(400, 3)
-        Me.subinc_chi_edu_high_val_label4.Name = "subinc_chi_edu_high_val_label4"
-        Me.subinc_chi_edu_high_val_label4.Size = New System.Drawing.Size(100, 12)
-        Me.subinc_chi_edu_high_val_label4.TabIndex = 10
-        Me.subinc_chi_edu_high_val_label4.Text = "高校"
-        '
-        'subinc_chi_edu_mid_val_det_btn4
-        '
-        Me.subinc_chi_edu_mid_val_det_btn4.Location = New System.Drawing.Point(350, 18)
-        Me.subinc_chi_edu_mid_val_det_btn4.Name = "subinc_chi_edu_mid_val_det_btn4"
-        Me.subinc_chi_edu_mid_val_det_btn4.Size = New System.Drawing.Size(40, 21)
-        Me.subinc_chi_edu_mid_val_det_btn4.TabIndex = 11
-        Me.subinc_chi_edu_mid_val_det_btn4.Text = "詳細"
-        Me.subinc_chi_edu_mid_val_det_btn4.UseVisualStyleBackColor = True
-        '
-        'subinc_chi_edu_mid_val_label4
-        '
-        Me.subinc_chi_edu_mid_val_label4.AutoSize = True
-        Me.subinc_chi_edu_mid_val_label4.Location = New System.Drawing.Point(290, 3)
-        Me.subinc_chi_edu_mid_val_label4.Name = "subinc_chi_edu_mid_val_label4"
-        Me.subinc_chi_edu_mid_val_label4.Size = New System.Drawing.Size(100, 12)
-        Me.subinc_chi_edu_mid_val_label4.TabIndex = 12
-        Me.subinc_chi_edu_mid_val_label4.Text = "中学校"
-        '
-        'subinc_chi_edu_ele_val_det_btn4
-        '
-        Me.subinc_chi_edu_ele_val_det_btn4.Location = New System.Drawing.Point(240, 18)
-        Me.subinc_chi_edu_ele_val_det_btn4.Name = "subinc_chi_edu_ele_val_det_btn4"
-        Me.subinc_chi_edu_ele_val_det_btn4.Size = New System.Drawing.Size(40, 21)
-        Me.subinc_chi_edu_ele_val_det_btn4.TabIndex = 13
-        Me.subinc_chi_edu_ele_val_det_btn4.Text = "詳細"
-        Me.subinc_chi_edu_ele_val_det_btn4.UseVisualStyleBackColor = True
-        '
-        'subinc_chi_edu_ele_val_label4
-        '
-        Me.subinc_chi_edu_ele_val_label4.AutoSize = True
-        Me.subinc_chi_edu_ele_val_label4.Location = New System.Drawing.Point(180, 3)
-        Me.subinc_chi_edu_ele_val_label4.Name = "subinc_chi_edu_ele_val_label4"
-        Me.subinc_chi_edu_ele_val_label4.Size = New System.Drawing.Size(100, 12)
-        Me.subinc_chi_edu_ele_val_label4.TabIndex = 14
-        Me.subinc_chi_edu_ele_val_label4.Text = "小学校"
-        '
-        'subinc_chi_edu_kind_val_det_btn4
-        '
-        Me.subinc_chi_edu_kind_val_det_btn4.Location = New System.Drawing.Point(130, 18)
-        Me.subinc_chi_edu_kind_val_det_btn4.Name = "subinc_chi_edu_kind_val_det_btn4"
-        Me.subinc_chi_edu_kind_val_det_btn4.Size = New System.Drawing.Size(40, 21)
-        Me.subinc_chi_edu_kind_val_det_btn4.TabIndex = 15
-        Me.subinc_chi_edu_kind_val_det_btn4.Text = "詳細"
-        Me.subinc_chi_edu_kind_val_det_btn4.UseVisualStyleBackColor = True
-        '
-        'subinc_chi_edu_kind_val_label4
-        '
-        Me.subinc_chi_edu_kind_val_label4.AutoSize = True
-        Me.subinc_chi_edu_kind_val_label4.Location = New System.Drawing.Point(70, 3)
-        Me.subinc_chi_edu_kind_val_label4.Name = "subinc_chi_edu_kind_val_label4"
-        Me.subinc_chi_edu_kind_val_label4.Size = New System.Drawing.Size(100, 12)
-        Me.subinc_chi_edu_kind_val_label4.TabIndex = 16
-        Me.subinc_chi_edu_kind_val_label4.Text = "幼稚園"
-        '
-        'subinc_chi_edu_school_val_label4
-        '
-        Me.subinc_chi_edu_school_val_label4.AutoSize = True
-        Me.subinc_chi_edu_school_val_label4.Location = New System.Drawing.Point(5, 24)
-        Me.subinc_chi_edu_school_val_label4.Name = "subinc_chi_edu_school_val_label4"
-        Me.subinc_chi_edu_school_val_label4.Size = New System.Drawing.Size(60, 12)
-        Me.subinc_chi_edu_school_val_label4.TabIndex = 17
-        Me.subinc_chi_edu_school_val_label4.Text = "教育費"
-        '
-        'subinc_chi_edu_school_test_val_btn4
-        '
-        Me.subinc_chi_edu_school_test_val_btn4.Location = New System.Drawing.Point(620, 17)
-        Me.subinc_chi_edu_school_test_val_btn4.Name = "subinc_chi_edu_school_test_val_btn4"
-        Me.subinc_chi_edu_school_test_val_btn4.Size = New System.Drawing.Size(100, 23)
-        Me.subinc_chi_edu_school_test_val_btn4.TabIndex = 18
-        Me.subinc_chi_edu_school_test_val_btn4.Text = "教育費参考資料"
-        Me.subinc_chi_edu_school_test_val_btn4.UseVisualStyleBackColor = True
-        '
-        'subinc_chi_edu_school_type_panel4
-        '
-        Me.subinc_chi_edu_school_type_panel4.Controls.Add(Me.subinc_chi_edu_area_mno4)
-        Me.subinc_chi_edu_school_type_panel4.Controls.Add(Me.subinc_chi_edu_area_label4)
-        Me.subinc_chi_edu_school_type_panel4.Controls.Add(Me.subinc_chi_edu_study_mno4)
-        Me.subinc_chi_edu_school_type_panel4.Controls.Add(Me.subinc_chi_edu_colleges_label4)
-        Me.subinc_chi_edu_school_type_panel4.Controls.Add(Me.subinc_chi_edu_college_mno4)
-        Me.subinc_chi_edu_school_type_panel4.Controls.Add(Me.subinc_chi_edu_high_school_mno4)
-        Me.subinc_chi_edu_school_type_panel4.Controls.Add(Me.subinc_chi_edu_mid_school_mno4)
-        Me.subinc_chi_edu_school_type_panel4.Controls.Add(Me.subinc_chi_edu_ele_school_mno4)
-        Me.subinc_chi_edu_school_type_panel4.Controls.Add(Me.subinc_chi_edu_kind_school_mno4)
-        Me.subinc_chi_edu_school_type_panel4.Controls.Add(Me.subinc_chi_edu_school_type_label4)
-        Me.subinc_chi_edu_school_type_panel4.Controls.Add(Me.subinc_chi_edu_college_label4)
-        Me.subinc_chi_edu_school_type_panel4.Controls.Add(Me.subinc_chi_edu_high_school_label4)
-        Me.subinc_chi_edu_school_type_panel4.Controls.Add(Me.subinc_chi_edu_mid_school_label4)
-        Me.subinc_chi_edu_school_type_panel4.Controls.Add(Me.subinc_chi_edu_ele_school_label4)
-        Me.subinc_chi_edu_school_type_panel4.Controls.Add(Me.subinc_chi_edu_kind_school_label4)
-        Me.subinc_chi_edu_school_type_panel4.Location = New System.Drawing.Point(3, 26)
-        Me.subinc_chi_edu_school_type_panel4.Name = "subinc_chi_edu_school_type_panel4"
-        Me.subinc_chi_edu_school_type_panel4.Size = New System.Drawing.Size(941, 46)
-        Me.subinc_chi_edu_school_type_panel4.TabIndex = 10
-        '
-        'subinc_chi_edu_area_mno4
-        '
-        Me.subinc_chi_edu_area_mno4.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl4_4BindingSource, "area_mno", True))
-        Me.subinc_chi_edu_area_mno4.DataSource = Me.Areamst34BindingSource
-        Me.subinc_chi_edu_area_mno4.DisplayMember = "area_name"
-        Me.subinc_chi_edu_area_mno4.FormattingEnabled = True
-        Me.subinc_chi_edu_area_mno4.Location = New System.Drawing.Point(730, 19)
-        Me.subinc_chi_edu_area_mno4.Name = "subinc_chi_edu_area_mno4"
-        Me.subinc_chi_edu_area_mno4.Size = New System.Drawing.Size(100, 20)
-        Me.subinc_chi_edu_area_mno4.TabIndex = 0
-        Me.subinc_chi_edu_area_mno4.ValueMember = "area_name"
-        '
-        'subinc_chi_edu_area_label4
-        '
-        Me.subinc_chi_edu_area_label4.AutoSize = True
-        Me.subinc_chi_edu_area_label4.Location = New System.Drawing.Point(730, 3)
-        Me.subinc_chi_edu_area_label4.Name = "subinc_chi_edu_area_label4"
-        Me.subinc_chi_edu_area_label4.Size = New System.Drawing.Size(100, 12)
-        Me.subinc_chi_edu_area_label4.TabIndex = 1
-        Me.subinc_chi_edu_area_label4.Text = "住まい"
-        '
-        'subinc_chi_edu_study_mno4
-        '
-        Me.subinc_chi_edu_study_mno4.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl4_4BindingSource, "study_mno", True))
-        Me.subinc_chi_edu_study_mno4.DataSource = Me.Studymst34BindingSource
-        Me.subinc_chi_edu_study_mno4.DisplayMember = "study_name"
-        Me.subinc_chi_edu_study_mno4.FormattingEnabled = True
-        Me.subinc_chi_edu_study_mno4.Location = New System.Drawing.Point(620, 19)
-        Me.subinc_chi_edu_study_mno4.Name = "subinc_chi_edu_study_mno4"
-        Me.subinc_chi_edu_study_mno4.Size = New System.Drawing.Size(100, 20)
-        Me.subinc_chi_edu_study_mno4.TabIndex = 2
-        Me.subinc_chi_edu_study_mno4.ValueMember = "study_name"
-        '
-        'subinc_chi_edu_colleges_label4
-        '
-        Me.subinc_chi_edu_colleges_label4.AutoSize = True
-        Me.subinc_chi_edu_colleges_label4.Location = New System.Drawing.Point(620, 3)
-        Me.subinc_chi_edu_colleges_label4.Name = "subinc_chi_edu_colleges_label4"
-        Me.subinc_chi_edu_colleges_label4.Size = New System.Drawing.Size(100, 12)
-        Me.subinc_chi_edu_colleges_label4.TabIndex = 3
-        Me.subinc_chi_edu_colleges_label4.Text = "学部"
-        '
-        'subinc_chi_edu_college_mno4
-        '
-        Me.subinc_chi_edu_college_mno4.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl4_4BindingSource, "collenge_mno", True))
-        Me.subinc_chi_edu_college_mno4.DataSource = Me.Collengemst34BindingSource
-        Me.subinc_chi_edu_college_mno4.DisplayMember = "collenge_name"
-        Me.subinc_chi_edu_college_mno4.FormattingEnabled = True
-        Me.subinc_chi_edu_college_mno4.Location = New System.Drawing.Point(510, 19)
-        Me.subinc_chi_edu_college_mno4.Name = "subinc_chi_edu_college_mno4"
-        Me.subinc_chi_edu_college_mno4.Size = New System.Drawing.Size(100, 20)
-        Me.subinc_chi_edu_college_mno4.TabIndex = 4
-        Me.subinc_chi_edu_college_mno4.ValueMember = "collenge_name"
-        '
-        'subinc_chi_edu_high_school_mno4
-        '
-        Me.subinc_chi_edu_high_school_mno4.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl4_4BindingSource, "high_school_mno", True))
-        Me.subinc_chi_edu_high_school_mno4.DataSource = Me.Schoolmstsi3BindingSource
-        Me.subinc_chi_edu_high_school_mno4.DisplayMember = "school_name"
-        Me.subinc_chi_edu_high_school_mno4.FormattingEnabled = True
-        Me.subinc_chi_edu_high_school_mno4.Location = New System.Drawing.Point(400, 19)
-        Me.subinc_chi_edu_high_school_mno4.Name = "subinc_chi_edu_high_school_mno4"
-        Me.subinc_chi_edu_high_school_mno4.Size = New System.Drawing.Size(100, 20)
-        Me.subinc_chi_edu_high_school_mno4.TabIndex = 5
-        Me.subinc_chi_edu_high_school_mno4.ValueMember = "school_name"
-        '
-        'subinc_chi_edu_mid_school_mno4
-        '
-        Me.subinc_chi_edu_mid_school_mno4.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl4_4BindingSource, "mid_school_mno", True))
-        Me.subinc_chi_edu_mid_school_mno4.DataSource = Me.Schoolmstsi31BindingSource
-        Me.subinc_chi_edu_mid_school_mno4.DisplayMember = "school_name"
-        Me.subinc_chi_edu_mid_school_mno4.FormattingEnabled = True
-        Me.subinc_chi_edu_mid_school_mno4.Location = New System.Drawing.Point(290, 19)
-        Me.subinc_chi_edu_mid_school_mno4.Name = "subinc_chi_edu_mid_school_mno4"
-        Me.subinc_chi_edu_mid_school_mno4.Size = New System.Drawing.Size(100, 20)
-        Me.subinc_chi_edu_mid_school_mno4.TabIndex = 6
-        Me.subinc_chi_edu_mid_school_mno4.ValueMember = "school_name"
-        '
-        'subinc_chi_edu_ele_school_mno4
-        '
-        Me.subinc_chi_edu_ele_school_mno4.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl4_4BindingSource, "ele_school_mno", True))
-        Me.subinc_chi_edu_ele_school_mno4.DataSource = Me.Schoolmstsi32BindingSource
-        Me.subinc_chi_edu_ele_school_mno4.DisplayMember = "school_name"
-        Me.subinc_chi_edu_ele_school_mno4.FormattingEnabled = True
-        Me.subinc_chi_edu_ele_school_mno4.Location = New System.Drawing.Point(180, 19)
-        Me.subinc_chi_edu_ele_school_mno4.Name = "subinc_chi_edu_ele_school_mno4"
-        Me.subinc_chi_edu_ele_school_mno4.Size = New System.Drawing.Size(100, 20)
-        Me.subinc_chi_edu_ele_school_mno4.TabIndex = 7
-        Me.subinc_chi_edu_ele_school_mno4.ValueMember = "school_name"
-        '
-        'subinc_chi_edu_kind_school_mno4
-        '
-        Me.subinc_chi_edu_kind_school_mno4.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl4_4BindingSource, "kind_school_mno", True))
-        Me.subinc_chi_edu_kind_school_mno4.DataSource = Me.Schoolmstsi33BindingSource
-        Me.subinc_chi_edu_kind_school_mno4.DisplayMember = "school_name"
-        Me.subinc_chi_edu_kind_school_mno4.FormattingEnabled = True
-        Me.subinc_chi_edu_kind_school_mno4.Location = New System.Drawing.Point(70, 19)
-        Me.subinc_chi_edu_kind_school_mno4.Name = "subinc_chi_edu_kind_school_mno4"
-        Me.subinc_chi_edu_kind_school_mno4.Size = New System.Drawing.Size(100, 20)
-        Me.subinc_chi_edu_kind_school_mno4.TabIndex = 8
-        Me.subinc_chi_edu_kind_school_mno4.ValueMember = "school_name"
-        '
-        'subinc_chi_edu_school_type_label4
-        '
-        Me.subinc_chi_edu_school_type_label4.AutoSize = True
-        Me.subinc_chi_edu_school_type_label4.Location = New System.Drawing.Point(5, 24)
-        Me.subinc_chi_edu_school_type_label4.Name = "subinc_chi_edu_school_type_label4"
-        Me.subinc_chi_edu_school_type_label4.Size = New System.Drawing.Size(60, 12)
-        Me.subinc_chi_edu_school_type_label4.TabIndex = 9
-        Me.subinc_chi_edu_school_type_label4.Text = "学校種別"
-        '
-        'subinc_chi_edu_college_label4
-        '
-        Me.subinc_chi_edu_college_label4.AutoSize = True
-        Me.subinc_chi_edu_college_label4.Location = New System.Drawing.Point(510, 3)
-        Me.subinc_chi_edu_college_label4.Name = "subinc_chi_edu_college_label4"
-        Me.subinc_chi_edu_college_label4.Size = New System.Drawing.Size(100, 12)
-        Me.subinc_chi_edu_college_label4.TabIndex = 10
-        Me.subinc_chi_edu_college_label4.Text = "大学"
-        '
-        'subinc_chi_edu_high_school_label4
-        '
-        Me.subinc_chi_edu_high_school_label4.AutoSize = True
-        Me.subinc_chi_edu_high_school_label4.Location = New System.Drawing.Point(400, 3)
-        Me.subinc_chi_edu_high_school_label4.Name = "subinc_chi_edu_high_school_label4"
-        Me.subinc_chi_edu_high_school_label4.Size = New System.Drawing.Size(100, 12)
-        Me.subinc_chi_edu_high_school_label4.TabIndex = 11
-        Me.subinc_chi_edu_high_school_label4.Text = "高校"
-        '
-        'subinc_chi_edu_mid_school_label4
-        '
-        Me.subinc_chi_edu_mid_school_label4.AutoSize = True
-        Me.subinc_chi_edu_mid_school_label4.Location = New System.Drawing.Point(290, 3)
-        Me.subinc_chi_edu_mid_school_label4.Name = "subinc_chi_edu_mid_school_label4"
-        Me.subinc_chi_edu_mid_school_label4.Size = New System.Drawing.Size(100, 12)
-        Me.subinc_chi_edu_mid_school_label4.TabIndex = 12
-        Me.subinc_chi_edu_mid_school_label4.Text = "中学校"
-        '
-        'subinc_chi_edu_ele_school_label4
-        '
-        Me.subinc_chi_edu_ele_school_label4.AutoSize = True
-        Me.subinc_chi_edu_ele_school_label4.Location = New System.Drawing.Point(180, 3)
-        Me.subinc_chi_edu_ele_school_label4.Name = "subinc_chi_edu_ele_school_label4"
-        Me.subinc_chi_edu_ele_school_label4.Size = New System.Drawing.Size(100, 12)
-        Me.subinc_chi_edu_ele_school_label4.TabIndex = 13
-        Me.subinc_chi_edu_ele_school_label4.Text = "小学校"
-        '
-        'subinc_chi_edu_kind_school_label4
-        '
-        Me.subinc_chi_edu_kind_school_label4.AutoSize = True
-        Me.subinc_chi_edu_kind_school_label4.Location = New System.Drawing.Point(70, 3)
-        Me.subinc_chi_edu_kind_school_label4.Name = "subinc_chi_edu_kind_school_label4"
-        Me.subinc_chi_edu_kind_school_label4.Size = New System.Drawing.Size(100, 12)
-        Me.subinc_chi_edu_kind_school_label4.TabIndex = 14
-        Me.subinc_chi_edu_kind_school_label4.Text = "幼稚園"
-        '
-        'subinc_chi_edu_all_val_panel4
-        '
-        Me.subinc_chi_edu_all_val_panel4.Controls.Add(Me.subinc_chi_edu_all_upval_label4)
-        Me.subinc_chi_edu_all_val_panel4.Controls.Add(Me.subinc_chi_edu_all_vals_label4)
-        Me.subinc_chi_edu_all_val_panel4.Location = New System.Drawing.Point(851, 74)
-        Me.subinc_chi_edu_all_val_panel4.Name = "subinc_chi_edu_all_val_panel4"
-        Me.subinc_chi_edu_all_val_panel4.Size = New System.Drawing.Size(91, 46)
-        Me.subinc_chi_edu_all_val_panel4.TabIndex = 11
-        '
-        'subinc_chi_edu_all_upval_label4
-        '
-        Me.subinc_chi_edu_all_upval_label4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_4BindingSource, "upall_val", True))
-        Me.subinc_chi_edu_all_upval_label4.Location = New System.Drawing.Point(3, 30)
-        Me.subinc_chi_edu_all_upval_label4.Name = "subinc_chi_edu_all_upval_label4"
-        Me.subinc_chi_edu_all_upval_label4.Size = New System.Drawing.Size(80, 12)
-        Me.subinc_chi_edu_all_upval_label4.TabIndex = 0
-        '
-        'subinc_chi_edu_all_vals_label4
-        '
-        Me.subinc_chi_edu_all_vals_label4.AutoSize = True
-        Me.subinc_chi_edu_all_vals_label4.Location = New System.Drawing.Point(3, 3)
-        Me.subinc_chi_edu_all_vals_label4.Name = "subinc_chi_edu_all_vals_label4"
-        Me.subinc_chi_edu_all_vals_label4.Size = New System.Drawing.Size(60, 12)
-        Me.subinc_chi_edu_all_vals_label4.TabIndex = 1
-        Me.subinc_chi_edu_all_vals_label4.Text = "合計金額"
-        '
-        'subinc_chi_edu3
-        '
-        Me.subinc_chi_edu3.Controls.Add(Me.subinc_chi_edu_grade_label3)
-        Me.subinc_chi_edu3.Controls.Add(Me.subinc_chi_edu_year_label3)
-        Me.subinc_chi_edu3.Controls.Add(Me.subinc_chi_edu_year_text3)
-        Me.subinc_chi_edu3.Controls.Add(Me.subinc_chi_edu_status_label3)
-        Me.subinc_chi_edu3.Controls.Add(Me.subinc_chi_edu_status_combo3)
-        Me.subinc_chi_edu3.Controls.Add(Me.subinc_chi_edu_fs_age_label3)
-        Me.subinc_chi_edu3.Controls.Add(Me.subinc_chi_edu_age_label3)
-        Me.subinc_chi_edu3.Controls.Add(Me.subinc_chi_edu_fsno_label3)
-        Me.subinc_chi_edu3.Controls.Add(Me.subinc_chi_edu_fsno_text3)
-        Me.subinc_chi_edu3.Controls.Add(Me.subinc_chi_edu_school_val_panel3)
-        Me.subinc_chi_edu3.Controls.Add(Me.subinc_chi_edu_school_type_panel3)
-        Me.subinc_chi_edu3.Controls.Add(Me.subinc_chi_edu_all_val_panel3)
-        Me.subinc_chi_edu3.Location = New System.Drawing.Point(6, 678)
-        Me.subinc_chi_edu3.Name = "subinc_chi_edu3"
-        Me.subinc_chi_edu3.Size = New System.Drawing.Size(951, 124)
-        Me.subinc_chi_edu3.TabIndex = 7
-        '
-        'subinc_chi_edu_grade_label3
-        '
-        Me.subinc_chi_edu_grade_label3.AutoSize = True
-        Me.subinc_chi_edu_grade_label3.Location = New System.Drawing.Point(413, 8)
-        Me.subinc_chi_edu_grade_label3.Name = "subinc_chi_edu_grade_label3"
-        Me.subinc_chi_edu_grade_label3.Size = New System.Drawing.Size(30, 12)
-        Me.subinc_chi_edu_grade_label3.TabIndex = 0
-        Me.subinc_chi_edu_grade_label3.Text = "年生"
-        '
-        'subinc_chi_edu_year_label3
-        '
-        Me.subinc_chi_edu_year_label3.AutoSize = True
-        Me.subinc_chi_edu_year_label3.Location = New System.Drawing.Point(351, 8)
-        Me.subinc_chi_edu_year_label3.Name = "subinc_chi_edu_year_label3"
-        Me.subinc_chi_edu_year_label3.Size = New System.Drawing.Size(30, 12)
-        Me.subinc_chi_edu_year_label3.TabIndex = 1
-        Me.subinc_chi_edu_year_label3.Text = "学年"
-        '
-        'subinc_chi_edu_year_text3
-        '
-        Me.subinc_chi_edu_year_text3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_3BindingSource, "sch_status_grade", True))
-        Me.subinc_chi_edu_year_text3.Location = New System.Drawing.Point(387, 8)
-        Me.subinc_chi_edu_year_text3.Name = "subinc_chi_edu_year_text3"
-        Me.subinc_chi_edu_year_text3.Size = New System.Drawing.Size(20, 12)
-        Me.subinc_chi_edu_year_text3.TabIndex = 2
-        '
-        'subinc_chi_edu_status_label3
-        '
-        Me.subinc_chi_edu_status_label3.AutoSize = True
-        Me.subinc_chi_edu_status_label3.Location = New System.Drawing.Point(229, 8)
-        Me.subinc_chi_edu_status_label3.Name = "subinc_chi_edu_status_label3"
-        Me.subinc_chi_edu_status_label3.Size = New System.Drawing.Size(50, 12)
-        Me.subinc_chi_edu_status_label3.TabIndex = 3
-        Me.subinc_chi_edu_status_label3.Text = "就学状況"
-        '
-        'subinc_chi_edu_status_combo3
-        '
-        Me.subinc_chi_edu_status_combo3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_3BindingSource, "sch_status_mno", True))
-        Me.subinc_chi_edu_status_combo3.Location = New System.Drawing.Point(285, 8)
-        Me.subinc_chi_edu_status_combo3.Name = "subinc_chi_edu_status_combo3"
-        Me.subinc_chi_edu_status_combo3.Size = New System.Drawing.Size(60, 12)
-        Me.subinc_chi_edu_status_combo3.TabIndex = 4
-        '
-        'subinc_chi_edu_fs_age_label3
-        '
-        Me.subinc_chi_edu_fs_age_label3.AutoSize = True
-        Me.subinc_chi_edu_fs_age_label3.Location = New System.Drawing.Point(183, 8)
-        Me.subinc_chi_edu_fs_age_label3.Name = "subinc_chi_edu_fs_age_label3"
-        Me.subinc_chi_edu_fs_age_label3.Size = New System.Drawing.Size(40, 12)
-        Me.subinc_chi_edu_fs_age_label3.TabIndex = 5
-        '
-        'subinc_chi_edu_age_label3
-        '
-        Me.subinc_chi_edu_age_label3.AutoSize = True
-        Me.subinc_chi_edu_age_label3.Location = New System.Drawing.Point(147, 8)
-        Me.subinc_chi_edu_age_label3.Name = "subinc_chi_edu_age_label3"
-        Me.subinc_chi_edu_age_label3.Size = New System.Drawing.Size(30, 12)
-        Me.subinc_chi_edu_age_label3.TabIndex = 6
-        Me.subinc_chi_edu_age_label3.Text = "年齢"
-        '
-        'subinc_chi_edu_fsno_label3
-        '
-        Me.subinc_chi_edu_fsno_label3.AutoSize = True
-        Me.subinc_chi_edu_fsno_label3.Location = New System.Drawing.Point(5, 8)
-        Me.subinc_chi_edu_fsno_label3.Name = "subinc_chi_edu_fsno_label3"
-        Me.subinc_chi_edu_fsno_label3.Size = New System.Drawing.Size(40, 12)
-        Me.subinc_chi_edu_fsno_label3.TabIndex = 7
-        Me.subinc_chi_edu_fsno_label3.Text = "お子様"
-        '
-        'subinc_chi_edu_fsno_text3
-        '
-        Me.subinc_chi_edu_fsno_text3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_3BindingSource, "child_edu_fs_no", True))
-        Me.subinc_chi_edu_fsno_text3.Location = New System.Drawing.Point(51, 8)
-        Me.subinc_chi_edu_fsno_text3.Name = "subinc_chi_edu_fsno_text3"
-        Me.subinc_chi_edu_fsno_text3.Size = New System.Drawing.Size(90, 12)
-        Me.subinc_chi_edu_fsno_text3.TabIndex = 8
-        '
-        'subinc_chi_edu_school_val_panel3
-        '
-        Me.subinc_chi_edu_school_val_panel3.Controls.Add(Me.subinc_chi_edu_all_val_label3)
-        Me.subinc_chi_edu_school_val_panel3.Controls.Add(Me.subinc_chi_edu_ele_school_val3)
-        Me.subinc_chi_edu_school_val_panel3.Controls.Add(Me.subinc_chi_edu_mid_school_val3)
-        Me.subinc_chi_edu_school_val_panel3.Controls.Add(Me.subinc_chi_edu_high_school_val3)
-        Me.subinc_chi_edu_school_val_panel3.Controls.Add(Me.subinc_chi_edu_college_school_val3)
-        Me.subinc_chi_edu_school_val_panel3.Controls.Add(Me.subinc_chi_edu_kind_school_val3)
-        Me.subinc_chi_edu_school_val_panel3.Controls.Add(Me.subinc_chi_edu_colleges_val_label3)
-        Me.subinc_chi_edu_school_val_panel3.Controls.Add(Me.subinc_chi_edu_college_val_det_btn3)
-        Me.subinc_chi_edu_school_val_panel3.Controls.Add(Me.subinc_chi_edu_college_val_label3)
-        Me.subinc_chi_edu_school_val_panel3.Controls.Add(Me.subinc_chi_edu_high_val_det_btn3)
-        Me.subinc_chi_edu_school_val_panel3.Controls.Add(Me.subinc_chi_edu_high_val_label3)
-        Me.subinc_chi_edu_school_val_panel3.Controls.Add(Me.subinc_chi_edu_mid_val_det_btn3)
-        Me.subinc_chi_edu_school_val_panel3.Controls.Add(Me.subinc_chi_edu_mid_val_label3)
-        Me.subinc_chi_edu_school_val_panel3.Controls.Add(Me.subinc_chi_edu_ele_val_det_btn3)
-        Me.subinc_chi_edu_school_val_panel3.Controls.Add(Me.subinc_chi_edu_ele_val_label3)
-        Me.subinc_chi_edu_school_val_panel3.Controls.Add(Me.subinc_chi_edu_kind_val_det_btn3)
-        Me.subinc_chi_edu_school_val_panel3.Controls.Add(Me.subinc_chi_edu_kind_val_label3)
-        Me.subinc_chi_edu_school_val_panel3.Controls.Add(Me.subinc_chi_edu_school_val_label3)
-        Me.subinc_chi_edu_school_val_panel3.Controls.Add(Me.subinc_chi_edu_school_test_val_btn3)
-        Me.subinc_chi_edu_school_val_panel3.Location = New System.Drawing.Point(3, 74)
-        Me.subinc_chi_edu_school_val_panel3.Name = "subinc_chi_edu_school_val_panel3"
-        Me.subinc_chi_edu_school_val_panel3.Size = New System.Drawing.Size(845, 46)
-        Me.subinc_chi_edu_school_val_panel3.TabIndex = 9
-        '
-        'subinc_chi_edu_all_val_label3
-        '
-        Me.subinc_chi_edu_all_val_label3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_3BindingSource, "all_val", True))
-        Me.subinc_chi_edu_all_val_label3.Location = New System.Drawing.Point(3, 17)
-        Me.subinc_chi_edu_all_val_label3.Name = "subinc_chi_edu_all_val_label3"
-        Me.subinc_chi_edu_all_val_label3.Size = New System.Drawing.Size(80, 12)
-        Me.subinc_chi_edu_all_val_label3.TabIndex = 0
-        '
-        'subinc_chi_edu_ele_school_val3
-        '
-        Me.subinc_chi_edu_ele_school_val3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_3BindingSource, "ele_school_val", True))
-        Me.subinc_chi_edu_ele_school_val3.Location = New System.Drawing.Point(180, 19)
-        Me.subinc_chi_edu_ele_school_val3.Name = "subinc_chi_edu_ele_school_val3"
-        Me.subinc_chi_edu_ele_school_val3.Size = New System.Drawing.Size(58, 19)
-        Me.subinc_chi_edu_ele_school_val3.TabIndex = 1
-        '
-        'subinc_chi_edu_mid_school_val3
-        '
-        Me.subinc_chi_edu_mid_school_val3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_3BindingSource, "mid_school_val", True))
-        Me.subinc_chi_edu_mid_school_val3.Location = New System.Drawing.Point(290, 19)
-        Me.subinc_chi_edu_mid_school_val3.Name = "subinc_chi_edu_mid_school_val3"
-        Me.subinc_chi_edu_mid_school_val3.Size = New System.Drawing.Size(58, 19)
-        Me.subinc_chi_edu_mid_school_val3.TabIndex = 2
-        '
-        'subinc_chi_edu_high_school_val3
-        '
-        Me.subinc_chi_edu_high_school_val3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_3BindingSource, "high_school_val", True))
-        Me.subinc_chi_edu_high_school_val3.Location = New System.Drawing.Point(400, 19)
-        Me.subinc_chi_edu_high_school_val3.Name = "subinc_chi_edu_high_school_val3"
-        Me.subinc_chi_edu_high_school_val3.Size = New System.Drawing.Size(58, 19)
-        Me.subinc_chi_edu_high_school_val3.TabIndex = 3
-        '
-        'subinc_chi_edu_college_school_val3
-        '
-        Me.subinc_chi_edu_college_school_val3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_3BindingSource, "univ_school_val", True))
-        Me.subinc_chi_edu_college_school_val3.Location = New System.Drawing.Point(510, 19)
-        Me.subinc_chi_edu_college_school_val3.Name = "subinc_chi_edu_college_school_val3"
-        Me.subinc_chi_edu_college_school_val3.Size = New System.Drawing.Size(58, 19)
-        Me.subinc_chi_edu_college_school_val3.TabIndex = 4
-        '
-        'subinc_chi_edu_kind_school_val3
-        '
-        Me.subinc_chi_edu_kind_school_val3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_3BindingSource, "kind_school_val", True))
-        Me.subinc_chi_edu_kind_school_val3.Location = New System.Drawing.Point(70, 19)
-        Me.subinc_chi_edu_kind_school_val3.Name = "subinc_chi_edu_kind_school_val3"
-        Me.subinc_chi_edu_kind_school_val3.Size = New System.Drawing.Size(58, 19)
-        Me.subinc_chi_edu_kind_school_val3.TabIndex = 5
-        '
-        'subinc_chi_edu_colleges_val_label3
-        '
-        Me.subinc_chi_edu_colleges_val_label3.AutoSize = True
-        Me.subinc_chi_edu_colleges_val_label3.Location = New System.Drawing.Point(620, 3)
-        Me.subinc_chi_edu_colleges_val_label3.Name = "subinc_chi_edu_colleges_val_label3"
-        Me.subinc_chi_edu_colleges_val_label3.Size = New System.Drawing.Size(100, 12)
-        Me.subinc_chi_edu_colleges_val_label3.TabIndex = 6
-        Me.subinc_chi_edu_colleges_val_label3.Text = "大学等"
-        '
-        'subinc_chi_edu_college_val_det_btn3
-        '
-        Me.subinc_chi_edu_college_val_det_btn3.Location = New System.Drawing.Point(570, 18)
-        Me.subinc_chi_edu_college_val_det_btn3.Name = "subinc_chi_edu_college_val_det_btn3"
-        Me.subinc_chi_edu_college_val_det_btn3.Size = New System.Drawing.Size(40, 21)
-        Me.subinc_chi_edu_college_val_det_btn3.TabIndex = 7
-        Me.subinc_chi_edu_college_val_det_btn3.Text = "詳細"
-        Me.subinc_chi_edu_college_val_det_btn3.UseVisualStyleBackColor = True
-        '
-        'subinc_chi_edu_college_val_label3
-        '
-        Me.subinc_chi_edu_college_val_label3.AutoSize = True
-        Me.subinc_chi_edu_college_val_label3.Location = New System.Drawing.Point(510, 3)
-        Me.subinc_chi_edu_college_val_label3.Name = "subinc_chi_edu_college_val_label3"
-        Me.subinc_chi_edu_college_val_label3.Size = New System.Drawing.Size(100, 12)
-        Me.subinc_chi_edu_college_val_label3.TabIndex = 8
-        Me.subinc_chi_edu_college_val_label3.Text = "大学"
-        '
-        'subinc_chi_edu_high_val_det_btn3
-        '
-        Me.subinc_chi_edu_high_val_det_btn3.Location = New System.Drawing.Point(460, 18)
-        Me.subinc_chi_edu_high_val_det_btn3.Name = "subinc_chi_edu_high_val_det_btn3"
-        Me.subinc_chi_edu_high_val_det_btn3.Size = New System.Drawing.Size(40, 21)
-        Me.subinc_chi_edu_high_val_det_btn3.TabIndex = 9
-        Me.subinc_chi_edu_high_val_det_btn3.Text = "詳細"
-        Me.subinc_chi_edu_high_val_det_btn3.UseVisualStyleBackColor = True
-        '
-        'subinc_chi_edu_high_val_label3
-        '
-        Me.subinc_chi_edu_high_val_label3.AutoSize = True
-        Me.subinc_chi_edu_high_val_label3.Location = New System.Drawing.Point(400, 3)
-        Me.subinc_chi_edu_high_val_label3.Name = "subinc_chi_edu_high_val_label3"
-        Me.subinc_chi_edu_high_val_label3.Size = New System.Drawing.Size(100, 12)
-        Me.subinc_chi_edu_high_val_label3.TabIndex = 10
-        Me.subinc_chi_edu_high_val_label3.Text = "高校"
-        '
-        'subinc_chi_edu_mid_val_det_btn3
-        '
-        Me.subinc_chi_edu_mid_val_det_btn3.Location = New System.Drawing.Point(350, 18)
-        Me.subinc_chi_edu_mid_val_det_btn3.Name = "subinc_chi_edu_mid_val_det_btn3"
-        Me.subinc_chi_edu_mid_val_det_btn3.Size = New System.Drawing.Size(40, 21)
-        Me.subinc_chi_edu_mid_val_det_btn3.TabIndex = 11
-        Me.subinc_chi_edu_mid_val_det_btn3.Text = "詳細"
-        Me.subinc_chi_edu_mid_val_det_btn3.UseVisualStyleBackColor = True
-        '
-        'subinc_chi_edu_mid_val_label3
-        '
-        Me.subinc_chi_edu_mid_val_label3.AutoSize = True
-        Me.subinc_chi_edu_mid_val_label3.Location = New System.Drawing.Point(290, 3)
-        Me.subinc_chi_edu_mid_val_label3.Name = "subinc_chi_edu_mid_val_label3"
-        Me.subinc_chi_edu_mid_val_label3.Size = New System.Drawing.Size(100, 12)
-        Me.subinc_chi_edu_mid_val_label3.TabIndex = 12
-        Me.subinc_chi_edu_mid_val_label3.Text = "中学校"
-        '
-        'subinc_chi_edu_ele_val_det_btn3
-        '
-        Me.subinc_chi_edu_ele_val_det_btn3.Location = New System.Drawing.Point(240, 18)
-        Me.subinc_chi_edu_ele_val_det_btn3.Name = "subinc_chi_edu_ele_val_det_btn3"
-        Me.subinc_chi_edu_ele_val_det_btn3.Size = New System.Drawing.Size(40, 21)
-        Me.subinc_chi_edu_ele_val_det_btn3.TabIndex = 13
-        Me.subinc_chi_edu_ele_val_det_btn3.Text = "詳細"
-        Me.subinc_chi_edu_ele_val_det_btn3.UseVisualStyleBackColor = True
-        '
-        'subinc_chi_edu_ele_val_label3
-        '
-        Me.subinc_chi_edu_ele_val_label3.AutoSize = True
-        Me.subinc_chi_edu_ele_val_label3.Location = New System.Drawing.Point(180, 3)
-        Me.subinc_chi_edu_ele_val_label3.Name = "subinc_chi_edu_ele_val_label3"
-        Me.subinc_chi_edu_ele_val_label3.Size = New System.Drawing.Size(100, 12)
-        Me.subinc_chi_edu_ele_val_label3.TabIndex = 14
-        Me.subinc_chi_edu_ele_val_label3.Text = "小学校"
-        '
-        'subinc_chi_edu_kind_val_det_btn3
-        '
-        Me.subinc_chi_edu_kind_val_det_btn3.Location = New System.Drawing.Point(130, 18)
-        Me.subinc_chi_edu_kind_val_det_btn3.Name = "subinc_chi_edu_kind_val_det_btn3"
-        Me.subinc_chi_edu_kind_val_det_btn3.Size = New System.Drawing.Size(40, 21)
-        Me.subinc_chi_edu_kind_val_det_btn3.TabIndex = 15
-        Me.subinc_chi_edu_kind_val_det_btn3.Text = "詳細"
-        Me.subinc_chi_edu_kind_val_det_btn3.UseVisualStyleBackColor = True
-        '
-        'subinc_chi_edu_kind_val_label3
-        '
-        Me.subinc_chi_edu_kind_val_label3.AutoSize = True
-        Me.subinc_chi_edu_kind_val_label3.Location = New System.Drawing.Point(70, 3)
-        Me.subinc_chi_edu_kind_val_label3.Name = "subinc_chi_edu_kind_val_label3"
-        Me.subinc_chi_edu_kind_val_label3.Size = New System.Drawing.Size(100, 12)
-        Me.subinc_chi_edu_kind_val_label3.TabIndex = 16
-        Me.subinc_chi_edu_kind_val_label3.Text = "幼稚園"
-        '
-        'subinc_chi_edu_school_val_label3
-        '
-        Me.subinc_chi_edu_school_val_label3.AutoSize = True
-        Me.subinc_chi_edu_school_val_label3.Location = New System.Drawing.Point(5, 24)
-        Me.subinc_chi_edu_school_val_label3.Name = "subinc_chi_edu_school_val_label3"
-        Me.subinc_chi_edu_school_val_label3.Size = New System.Drawing.Size(60, 12)
-        Me.subinc_chi_edu_school_val_label3.TabIndex = 17
-        Me.subinc_chi_edu_school_val_label3.Text = "教育費"
-        '
-        'subinc_chi_edu_school_test_val_btn3
-        '
-        Me.subinc_chi_edu_school_test_val_btn3.Location = New System.Drawing.Point(620, 17)
-        Me.subinc_chi_edu_school_test_val_btn3.Name = "subinc_chi_edu_school_test_val_btn3"
-        Me.subinc_chi_edu_school_test_val_btn3.Size = New System.Drawing.Size(100, 23)
-        Me.subinc_chi_edu_school_test_val_btn3.TabIndex = 18
-        Me.subinc_chi_edu_school_test_val_btn3.Text = "教育費参考資料"
-        Me.subinc_chi_edu_school_test_val_btn3.UseVisualStyleBackColor = True
-        '
-        'subinc_chi_edu_school_type_panel3
-        '
-        Me.subinc_chi_edu_school_type_panel3.Controls.Add(Me.subinc_chi_edu_area_mno3)
-        Me.subinc_chi_edu_school_type_panel3.Controls.Add(Me.subinc_chi_edu_area_label3)
-        Me.subinc_chi_edu_school_type_panel3.Controls.Add(Me.subinc_chi_edu_study_mno3)
-        Me.subinc_chi_edu_school_type_panel3.Controls.Add(Me.subinc_chi_edu_colleges_label3)
-        Me.subinc_chi_edu_school_type_panel3.Controls.Add(Me.subinc_chi_edu_college_mno3)
-        Me.subinc_chi_edu_school_type_panel3.Controls.Add(Me.subinc_chi_edu_high_school_mno3)
-        Me.subinc_chi_edu_school_type_panel3.Controls.Add(Me.subinc_chi_edu_mid_school_mno3)
-        Me.subinc_chi_edu_school_type_panel3.Controls.Add(Me.subinc_chi_edu_ele_school_mno3)
-        Me.subinc_chi_edu_school_type_panel3.Controls.Add(Me.subinc_chi_edu_kind_school_mno3)
-        Me.subinc_chi_edu_school_type_panel3.Controls.Add(Me.subinc_chi_edu_school_type_label3)
-        Me.subinc_chi_edu_school_type_panel3.Controls.Add(Me.subinc_chi_edu_college_label3)
-        Me.subinc_chi_edu_school_type_panel3.Controls.Add(Me.subinc_chi_edu_high_school_label3)
-        Me.subinc_chi_edu_school_type_panel3.Controls.Add(Me.subinc_chi_edu_mid_school_label3)
-        Me.subinc_chi_edu_school_type_panel3.Controls.Add(Me.subinc_chi_edu_ele_school_label3)
-        Me.subinc_chi_edu_school_type_panel3.Controls.Add(Me.subinc_chi_edu_kind_school_label3)
-        Me.subinc_chi_edu_school_type_panel3.Location = New System.Drawing.Point(3, 26)
-        Me.subinc_chi_edu_school_type_panel3.Name = "subinc_chi_edu_school_type_panel3"
-        Me.subinc_chi_edu_school_type_panel3.Size = New System.Drawing.Size(941, 46)
-        Me.subinc_chi_edu_school_type_panel3.TabIndex = 10
-        '
-        'subinc_chi_edu_area_mno3
-        '
-        Me.subinc_chi_edu_area_mno3.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl4_3BindingSource, "area_mno", True))
-        Me.subinc_chi_edu_area_mno3.DataSource = Me.Areamst24BindingSource
-        Me.subinc_chi_edu_area_mno3.DisplayMember = "area_name"
-        Me.subinc_chi_edu_area_mno3.FormattingEnabled = True
-        Me.subinc_chi_edu_area_mno3.Location = New System.Drawing.Point(730, 19)
-        Me.subinc_chi_edu_area_mno3.Name = "subinc_chi_edu_area_mno3"
-        Me.subinc_chi_edu_area_mno3.Size = New System.Drawing.Size(100, 20)
-        Me.subinc_chi_edu_area_mno3.TabIndex = 0
-        Me.subinc_chi_edu_area_mno3.ValueMember = "area_name"
-        '
-        'subinc_chi_edu_area_label3
-        '
-        Me.subinc_chi_edu_area_label3.AutoSize = True
-        Me.subinc_chi_edu_area_label3.Location = New System.Drawing.Point(730, 3)
-        Me.subinc_chi_edu_area_label3.Name = "subinc_chi_edu_area_label3"
-        Me.subinc_chi_edu_area_label3.Size = New System.Drawing.Size(100, 12)
-        Me.subinc_chi_edu_area_label3.TabIndex = 1
-        Me.subinc_chi_edu_area_label3.Text = "住まい"
-        '
-        'subinc_chi_edu_study_mno3
-        '
-        Me.subinc_chi_edu_study_mno3.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl4_3BindingSource, "study_mno", True))
-        Me.subinc_chi_edu_study_mno3.DataSource = Me.Studymst24BindingSource
-        Me.subinc_chi_edu_study_mno3.DisplayMember = "study_name"
-        Me.subinc_chi_edu_study_mno3.FormattingEnabled = True
-        Me.subinc_chi_edu_study_mno3.Location = New System.Drawing.Point(620, 19)
-        Me.subinc_chi_edu_study_mno3.Name = "subinc_chi_edu_study_mno3"
-        Me.subinc_chi_edu_study_mno3.Size = New System.Drawing.Size(100, 20)
-        Me.subinc_chi_edu_study_mno3.TabIndex = 2
-        Me.subinc_chi_edu_study_mno3.ValueMember = "study_name"
-        '
-        'subinc_chi_edu_colleges_label3
-        '
-        Me.subinc_chi_edu_colleges_label3.AutoSize = True
-        Me.subinc_chi_edu_colleges_label3.Location = New System.Drawing.Point(620, 3)
-        Me.subinc_chi_edu_colleges_label3.Name = "subinc_chi_edu_colleges_label3"
-        Me.subinc_chi_edu_colleges_label3.Size = New System.Drawing.Size(100, 12)
-        Me.subinc_chi_edu_colleges_label3.TabIndex = 3
-        Me.subinc_chi_edu_colleges_label3.Text = "学部"
-        '
-        'subinc_chi_edu_college_mno3
-        '
-        Me.subinc_chi_edu_college_mno3.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl4_3BindingSource, "collenge_mno", True))
-        Me.subinc_chi_edu_college_mno3.DataSource = Me.Collengemst24BindingSource
-        Me.subinc_chi_edu_college_mno3.DisplayMember = "collenge_name"
-        Me.subinc_chi_edu_college_mno3.FormattingEnabled = True
-        Me.subinc_chi_edu_college_mno3.Location = New System.Drawing.Point(510, 19)
-        Me.subinc_chi_edu_college_mno3.Name = "subinc_chi_edu_college_mno3"
-        Me.subinc_chi_edu_college_mno3.Size = New System.Drawing.Size(100, 20)
-        Me.subinc_chi_edu_college_mno3.TabIndex = 4
-        Me.subinc_chi_edu_college_mno3.ValueMember = "collenge_name"
-        '
-        'subinc_chi_edu_high_school_mno3
-        '
-        Me.subinc_chi_edu_high_school_mno3.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl4_3BindingSource, "high_school_mno", True))
-        Me.subinc_chi_edu_high_school_mno3.DataSource = Me.Schoolmstsi2BindingSource
-        Me.subinc_chi_edu_high_school_mno3.DisplayMember = "school_name"
-        Me.subinc_chi_edu_high_school_mno3.FormattingEnabled = True
-        Me.subinc_chi_edu_high_school_mno3.Location = New System.Drawing.Point(400, 19)
-        Me.subinc_chi_edu_high_school_mno3.Name = "subinc_chi_edu_high_school_mno3"
-        Me.subinc_chi_edu_high_school_mno3.Size = New System.Drawing.Size(100, 20)
-        Me.subinc_chi_edu_high_school_mno3.TabIndex = 5
-        Me.subinc_chi_edu_high_school_mno3.ValueMember = "school_name"
-        '
-        'subinc_chi_edu_mid_school_mno3
-        '
-        Me.subinc_chi_edu_mid_school_mno3.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl4_3BindingSource, "mid_school_mno", True))
-        Me.subinc_chi_edu_mid_school_mno3.DataSource = Me.Schoolmstsi21BindingSource
-        Me.subinc_chi_edu_mid_school_mno3.DisplayMember = "school_name"
-        Me.subinc_chi_edu_mid_school_mno3.FormattingEnabled = True
-        Me.subinc_chi_edu_mid_school_mno3.Location = New System.Drawing.Point(290, 19)
-        Me.subinc_chi_edu_mid_school_mno3.Name = "subinc_chi_edu_mid_school_mno3"
-        Me.subinc_chi_edu_mid_school_mno3.Size = New System.Drawing.Size(100, 20)
-        Me.subinc_chi_edu_mid_school_mno3.TabIndex = 6
-        Me.subinc_chi_edu_mid_school_mno3.ValueMember = "school_name"
-        '
-        'subinc_chi_edu_ele_school_mno3
-        '
-        Me.subinc_chi_edu_ele_school_mno3.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl4_3BindingSource, "ele_school_mno", True))
-        Me.subinc_chi_edu_ele_school_mno3.DataSource = Me.Schoolmstsi22BindingSource
-        Me.subinc_chi_edu_ele_school_mno3.DisplayMember = "school_name"
-        Me.subinc_chi_edu_ele_school_mno3.FormattingEnabled = True
-        Me.subinc_chi_edu_ele_school_mno3.Location = New System.Drawing.Point(180, 19)
-        Me.subinc_chi_edu_ele_school_mno3.Name = "subinc_chi_edu_ele_school_mno3"
-        Me.subinc_chi_edu_ele_school_mno3.Size = New System.Drawing.Size(100, 20)
-        Me.subinc_chi_edu_ele_school_mno3.TabIndex = 7
-        Me.subinc_chi_edu_ele_school_mno3.ValueMember = "school_name"
-        '
-        'subinc_chi_edu_kind_school_mno3
-        '
-        Me.subinc_chi_edu_kind_school_mno3.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl4_3BindingSource, "kind_school_mno", True))
-        Me.subinc_chi_edu_kind_school_mno3.DataSource = Me.Schoolmstsi23BindingSource
-        Me.subinc_chi_edu_kind_school_mno3.DisplayMember = "school_name"
-        Me.subinc_chi_edu_kind_school_mno3.FormattingEnabled = True
-        Me.subinc_chi_edu_kind_school_mno3.Location = New System.Drawing.Point(70, 19)
-        Me.subinc_chi_edu_kind_school_mno3.Name = "subinc_chi_edu_kind_school_mno3"
-        Me.subinc_chi_edu_kind_school_mno3.Size = New System.Drawing.Size(100, 20)
-        Me.subinc_chi_edu_kind_school_mno3.TabIndex = 8
-        Me.subinc_chi_edu_kind_school_mno3.ValueMember = "school_name"
-        '
-        'subinc_chi_edu_school_type_label3
-        '
-        Me.subinc_chi_edu_school_type_label3.AutoSize = True
-        Me.subinc_chi_edu_school_type_label3.Location = New System.Drawing.Point(5, 24)
-        Me.subinc_chi_edu_school_type_label3.Name = "subinc_chi_edu_school_type_label3"
-        Me.subinc_chi_edu_school_type_label3.Size = New System.Drawing.Size(60, 12)
-        Me.subinc_chi_edu_school_type_label3.TabIndex = 9
-        Me.subinc_chi_edu_school_type_label3.Text = "学校種別"
-        '
-        'subinc_chi_edu_college_label3
-        '
-        Me.subinc_chi_edu_college_label3.AutoSize = True
-        Me.subinc_chi_edu_college_label3.Location = New System.Drawing.Point(510, 3)
-        Me.subinc_chi_edu_college_label3.Name = "subinc_chi_edu_college_label3"
-        Me.subinc_chi_edu_college_label3.Size = New System.Drawing.Size(100, 12)
-        Me.subinc_chi_edu_college_label3.TabIndex = 10
-        Me.subinc_chi_edu_college_label3.Text = "大学"
-        '
-        'subinc_chi_edu_high_school_label3
-        '
-        Me.subinc_chi_edu_high_school_label3.AutoSize = True
-        Me.subinc_chi_edu_high_school_label3.Location = New System.Drawing.Point(400, 3)
-        Me.subinc_chi_edu_high_school_label3.Name = "subinc_chi_edu_high_school_label3"
-        Me.subinc_chi_edu_high_school_label3.Size = New System.Drawing.Size(100, 12)
-        Me.subinc_chi_edu_high_school_label3.TabIndex = 11
-        Me.subinc_chi_edu_high_school_label3.Text = "高校"
-        '
-        'subinc_chi_edu_mid_school_label3
-        '
-        Me.subinc_chi_edu_mid_school_label3.AutoSize = True
-        Me.subinc_chi_edu_mid_school_label3.Location = New System.Drawing.Point(290, 3)
-        Me.subinc_chi_edu_mid_school_label3.Name = "subinc_chi_edu_mid_school_label3"
-        Me.subinc_chi_edu_mid_school_label3.Size = New System.Drawing.Size(100, 12)
-        Me.subinc_chi_edu_mid_school_label3.TabIndex = 12
-        Me.subinc_chi_edu_mid_school_label3.Text = "中学校"
-        '
-        'subinc_chi_edu_ele_school_label3
-        '
-        Me.subinc_chi_edu_ele_school_label3.AutoSize = True
-        Me.subinc_chi_edu_ele_school_label3.Location = New System.Drawing.Point(180, 3)
-        Me.subinc_chi_edu_ele_school_label3.Name = "subinc_chi_edu_ele_school_label3"
-        Me.subinc_chi_edu_ele_school_label3.Size = New System.Drawing.Size(100, 12)
-        Me.subinc_chi_edu_ele_school_label3.TabIndex = 13
-        Me.subinc_chi_edu_ele_school_label3.Text = "小学校"
-        '
-        'subinc_chi_edu_kind_school_label3
-        '
-        Me.subinc_chi_edu_kind_school_label3.AutoSize = True
-        Me.subinc_chi_edu_kind_school_label3.Location = New System.Drawing.Point(70, 3)
-        Me.subinc_chi_edu_kind_school_label3.Name = "subinc_chi_edu_kind_school_label3"
-        Me.subinc_chi_edu_kind_school_label3.Size = New System.Drawing.Size(100, 12)
-        Me.subinc_chi_edu_kind_school_label3.TabIndex = 14
-        Me.subinc_chi_edu_kind_school_label3.Text = "幼稚園"
-        '
-        'subinc_chi_edu_all_val_panel3
-        '
-        Me.subinc_chi_edu_all_val_panel3.Controls.Add(Me.subinc_chi_edu_all_upval_label3)
-        Me.subinc_chi_edu_all_val_panel3.Controls.Add(Me.subinc_chi_edu_all_vals_label3)
-        Me.subinc_chi_edu_all_val_panel3.Location = New System.Drawing.Point(851, 74)
-        Me.subinc_chi_edu_all_val_panel3.Name = "subinc_chi_edu_all_val_panel3"
-        Me.subinc_chi_edu_all_val_panel3.Size = New System.Drawing.Size(91, 46)
-        Me.subinc_chi_edu_all_val_panel3.TabIndex = 11
-        '
-        'subinc_chi_edu_all_upval_label3
-        '
-        Me.subinc_chi_edu_all_upval_label3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_3BindingSource, "upall_val", True))
-        Me.subinc_chi_edu_all_upval_label3.Location = New System.Drawing.Point(3, 30)
-        Me.subinc_chi_edu_all_upval_label3.Name = "subinc_chi_edu_all_upval_label3"
-        Me.subinc_chi_edu_all_upval_label3.Size = New System.Drawing.Size(80, 12)
-        Me.subinc_chi_edu_all_upval_label3.TabIndex = 0
-        '
-        'subinc_chi_edu_all_vals_label3
-        '
-        Me.subinc_chi_edu_all_vals_label3.AutoSize = True
-        Me.subinc_chi_edu_all_vals_label3.Location = New System.Drawing.Point(3, 3)
-        Me.subinc_chi_edu_all_vals_label3.Name = "subinc_chi_edu_all_vals_label3"
-        Me.subinc_chi_edu_all_vals_label3.Size = New System.Drawing.Size(60, 12)
-        Me.subinc_chi_edu_all_vals_label3.TabIndex = 1
-        Me.subinc_chi_edu_all_vals_label3.Text = "合計金額"
-        '
-        'subinc_chi_edu2
-        '
-        Me.subinc_chi_edu2.Controls.Add(Me.subinc_chi_edu_grade_label2)
-        Me.subinc_chi_edu2.Controls.Add(Me.subinc_chi_edu_year_label2)
-        Me.subinc_chi_edu2.Controls.Add(Me.subinc_chi_edu_year_text2)
-        Me.subinc_chi_edu2.Controls.Add(Me.subinc_chi_edu_status_label2)
-        Me.subinc_chi_edu2.Controls.Add(Me.subinc_chi_edu_status_combo2)
-        Me.subinc_chi_edu2.Controls.Add(Me.subinc_chi_edu_fs_age_label2)
-        Me.subinc_chi_edu2.Controls.Add(Me.subinc_chi_edu_age_label2)
-        Me.subinc_chi_edu2.Controls.Add(Me.subinc_chi_edu_fsno_label2)
-        Me.subinc_chi_edu2.Controls.Add(Me.subinc_chi_edu_fsno_text2)
-        Me.subinc_chi_edu2.Controls.Add(Me.subinc_chi_edu_school_val_panel2)
-        Me.subinc_chi_edu2.Controls.Add(Me.subinc_chi_edu_school_type_panel2)
-        Me.subinc_chi_edu2.Controls.Add(Me.subinc_chi_edu_all_val_panel2)
-        Me.subinc_chi_edu2.Location = New System.Drawing.Point(6, 806)
-        Me.subinc_chi_edu2.Name = "subinc_chi_edu2"
-        Me.subinc_chi_edu2.Size = New System.Drawing.Size(951, 124)
-        Me.subinc_chi_edu2.TabIndex = 8
-        '
-        'subinc_chi_edu_grade_label2
-        '
-        Me.subinc_chi_edu_grade_label2.AutoSize = True
-        Me.subinc_chi_edu_grade_label2.Location = New System.Drawing.Point(413, 8)
-        Me.subinc_chi_edu_grade_label2.Name = "subinc_chi_edu_grade_label2"
-        Me.subinc_chi_edu_grade_label2.Size = New System.Drawing.Size(30, 12)
-        Me.subinc_chi_edu_grade_label2.TabIndex = 0
-        Me.subinc_chi_edu_grade_label2.Text = "年生"
-        '
-        'subinc_chi_edu_year_label2
-        '
-        Me.subinc_chi_edu_year_label2.AutoSize = True
-        Me.subinc_chi_edu_year_label2.Location = New System.Drawing.Point(351, 8)
-        Me.subinc_chi_edu_year_label2.Name = "subinc_chi_edu_year_label2"
-        Me.subinc_chi_edu_year_label2.Size = New System.Drawing.Size(30, 12)
-        Me.subinc_chi_edu_year_label2.TabIndex = 1
-        Me.subinc_chi_edu_year_label2.Text = "学年"
-        '
-        'subinc_chi_edu_year_text2
-        '
-        Me.subinc_chi_edu_year_text2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_2BindingSource, "sch_status_grade", True))
-        Me.subinc_chi_edu_year_text2.Location = New System.Drawing.Point(387, 8)
-        Me.subinc_chi_edu_year_text2.Name = "subinc_chi_edu_year_text2"
-        Me.subinc_chi_edu_year_text2.Size = New System.Drawing.Size(20, 12)
-        Me.subinc_chi_edu_year_text2.TabIndex = 2
-        '
-        'subinc_chi_edu_status_label2
-        '
-        Me.subinc_chi_edu_status_label2.AutoSize = True
-        Me.subinc_chi_edu_status_label2.Location = New System.Drawing.Point(229, 8)
-        Me.subinc_chi_edu_status_label2.Name = "subinc_chi_edu_status_label2"
-        Me.subinc_chi_edu_status_label2.Size = New System.Drawing.Size(50, 12)
-        Me.subinc_chi_edu_status_label2.TabIndex = 3
-        Me.subinc_chi_edu_status_label2.Text = "就学状況"
-        '
-        'subinc_chi_edu_status_combo2
-        '
-        Me.subinc_chi_edu_status_combo2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_2BindingSource, "sch_status_mno", True))
-        Me.subinc_chi_edu_status_combo2.Location = New System.Drawing.Point(285, 8)
-        Me.subinc_chi_edu_status_combo2.Name = "subinc_chi_edu_status_combo2"
-        Me.subinc_chi_edu_status_combo2.Size = New System.Drawing.Size(60, 12)
-        Me.subinc_chi_edu_status_combo2.TabIndex = 4
-        '
-        'subinc_chi_edu_fs_age_label2
-        '
-        Me.subinc_chi_edu_fs_age_label2.AutoSize = True
-        Me.subinc_chi_edu_fs_age_label2.Location = New System.Drawing.Point(183, 8)
-        Me.subinc_chi_edu_fs_age_label2.Name = "subinc_chi_edu_fs_age_label2"
-        Me.subinc_chi_edu_fs_age_label2.Size = New System.Drawing.Size(40, 12)
-        Me.subinc_chi_edu_fs_age_label2.TabIndex = 5
-        '
-        'subinc_chi_edu_age_label2
-        '
-        Me.subinc_chi_edu_age_label2.AutoSize = True
-        Me.subinc_chi_edu_age_label2.Location = New System.Drawing.Point(147, 8)
-        Me.subinc_chi_edu_age_label2.Name = "subinc_chi_edu_age_label2"
-        Me.subinc_chi_edu_age_label2.Size = New System.Drawing.Size(30, 12)
-        Me.subinc_chi_edu_age_label2.TabIndex = 6
-        Me.subinc_chi_edu_age_label2.Text = "年齢"
-        '
-        'subinc_chi_edu_fsno_label2
-        '
-        Me.subinc_chi_edu_fsno_label2.AutoSize = True
-        Me.subinc_chi_edu_fsno_label2.Location = New System.Drawing.Point(5, 8)
-        Me.subinc_chi_edu_fsno_label2.Name = "subinc_chi_edu_fsno_label2"
-        Me.subinc_chi_edu_fsno_label2.Size = New System.Drawing.Size(40, 12)
-        Me.subinc_chi_edu_fsno_label2.TabIndex = 7
-        Me.subinc_chi_edu_fsno_label2.Text = "お子様"
-        '
-        'subinc_chi_edu_fsno_text2
-        '
-        Me.subinc_chi_edu_fsno_text2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_2BindingSource, "child_edu_fs_no", True))
-        Me.subinc_chi_edu_fsno_text2.Location = New System.Drawing.Point(51, 8)
-        Me.subinc_chi_edu_fsno_text2.Name = "subinc_chi_edu_fsno_text2"
-        Me.subinc_chi_edu_fsno_text2.Size = New System.Drawing.Size(90, 12)
-        Me.subinc_chi_edu_fsno_text2.TabIndex = 8
-        '
-        'subinc_chi_edu_school_val_panel2
-        '
-        Me.subinc_chi_edu_school_val_panel2.Controls.Add(Me.subinc_chi_edu_all_val_label2)
-        Me.subinc_chi_edu_school_val_panel2.Controls.Add(Me.subinc_chi_edu_ele_school_val2)
-        Me.subinc_chi_edu_school_val_panel2.Controls.Add(Me.subinc_chi_edu_mid_school_val2)
-        Me.subinc_chi_edu_school_val_panel2.Controls.Add(Me.subinc_chi_edu_high_school_val2)
-        Me.subinc_chi_edu_school_val_panel2.Controls.Add(Me.subinc_chi_edu_college_school_val2)
-        Me.subinc_chi_edu_school_val_panel2.Controls.Add(Me.subinc_chi_edu_kind_school_val2)
-        Me.subinc_chi_edu_school_val_panel2.Controls.Add(Me.subinc_chi_edu_colleges_val_label2)
-        Me.subinc_chi_edu_school_val_panel2.Controls.Add(Me.subinc_chi_edu_college_val_det_btn2)
-        Me.subinc_chi_edu_school_val_panel2.Controls.Add(Me.subinc_chi_edu_college_val_label2)
-        Me.subinc_chi_edu_school_val_panel2.Controls.Add(Me.subinc_chi_edu_high_val_det_btn2)
-        Me.subinc_chi_edu_school_val_panel2.Controls.Add(Me.subinc_chi_edu_high_val_label2)
-        Me.subinc_chi_edu_school_val_panel2.Controls.Add(Me.subinc_chi_edu_mid_val_det_btn2)
-        Me.subinc_chi_edu_school_val_panel2.Controls.Add(Me.subinc_chi_edu_mid_val_label2)
-        Me.subinc_chi_edu_school_val_panel2.Controls.Add(Me.subinc_chi_edu_ele_val_det_btn2)
-        Me.subinc_chi_edu_school_val_panel2.Controls.Add(Me.subinc_chi_edu_ele_val_label2)
-        Me.subinc_chi_edu_school_val_panel2.Controls.Add(Me.subinc_chi_edu_kind_val_det_btn2)
-        Me.subinc_chi_edu_school_val_panel2.Controls.Add(Me.subinc_chi_edu_kind_val_label2)
-        Me.subinc_chi_edu_school_val_panel2.Controls.Add(Me.subinc_chi_edu_school_val_label2)
-        Me.subinc_chi_edu_school_val_panel2.Controls.Add(Me.subinc_chi_edu_school_test_val_btn2)
-        Me.subinc_chi_edu_school_val_panel2.Location = New System.Drawing.Point(3, 74)
-        Me.subinc_chi_edu_school_val_panel2.Name = "subinc_chi_edu_school_val_panel2"
-        Me.subinc_chi_edu_school_val_panel2.Size = New System.Drawing.Size(845, 46)
-        Me.subinc_chi_edu_school_val_panel2.TabIndex = 9
-        '
-        'subinc_chi_edu_all_val_label2
-        '
-        Me.subinc_chi_edu_all_val_label2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_2BindingSource, "all_val", True))
-        Me.subinc_chi_edu_all_val_label2.Location = New System.Drawing.Point(3, 17)
-        Me.subinc_chi_edu_all_val_label2.Name = "subinc_chi_edu_all_val_label2"
-        Me.subinc_chi_edu_all_val_label2.Size = New System.Drawing.Size(80, 12)
-        Me.subinc_chi_edu_all_val_label2.TabIndex = 0
-        '
-        'subinc_chi_edu_ele_school_val2
-        '
-        Me.subinc_chi_edu_ele_school_val2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_2BindingSource, "ele_school_val", True))
-        Me.subinc_chi_edu_ele_school_val2.Location = New System.Drawing.Point(180, 19)
-        Me.subinc_chi_edu_ele_school_val2.Name = "subinc_chi_edu_ele_school_val2"
-        Me.subinc_chi_edu_ele_school_val2.Size = New System.Drawing.Size(58, 19)
-        Me.subinc_chi_edu_ele_school_val2.TabIndex = 1
-        '
-        'subinc_chi_edu_mid_school_val2
-        '
-        Me.subinc_chi_edu_mid_school_val2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_2BindingSource, "mid_school_val", True))
-        Me.subinc_chi_edu_mid_school_val2.Location = New System.Drawing.Point(290, 19)
-        Me.subinc_chi_edu_mid_school_val2.Name = "subinc_chi_edu_mid_school_val2"
-        Me.subinc_chi_edu_mid_school_val2.Size = New System.Drawing.Size(58, 19)
-        Me.subinc_chi_edu_mid_school_val2.TabIndex = 2
-        '
-        'subinc_chi_edu_high_school_val2
-        '
-        Me.subinc_chi_edu_high_school_val2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_2BindingSource, "high_school_val", True))
-        Me.subinc_chi_edu_high_school_val2.Location = New System.Drawing.Point(400, 19)
-        Me.subinc_chi_edu_high_school_val2.Name = "subinc_chi_edu_high_school_val2"
-        Me.subinc_chi_edu_high_school_val2.Size = New System.Drawing.Size(58, 19)
-        Me.subinc_chi_edu_high_school_val2.TabIndex = 3
-        '
-        'subinc_chi_edu_college_school_val2
-        '
-        Me.subinc_chi_edu_college_school_val2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_2BindingSource, "univ_school_val", True))
-        Me.subinc_chi_edu_college_school_val2.Location = New System.Drawing.Point(510, 19)
-        Me.subinc_chi_edu_college_school_val2.Name = "subinc_chi_edu_college_school_val2"
-        Me.subinc_chi_edu_college_school_val2.Size = New System.Drawing.Size(58, 19)
-        Me.subinc_chi_edu_college_school_val2.TabIndex = 4
-        '
-        'subinc_chi_edu_kind_school_val2
-        '
-        Me.subinc_chi_edu_kind_school_val2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_2BindingSource, "kind_school_val", True))
-        Me.subinc_chi_edu_kind_school_val2.Location = New System.Drawing.Point(70, 19)
-        Me.subinc_chi_edu_kind_school_val2.Name = "subinc_chi_edu_kind_school_val2"
-        Me.subinc_chi_edu_kind_school_val2.Size = New System.Drawing.Size(58, 19)
-        Me.subinc_chi_edu_kind_school_val2.TabIndex = 5
-        '
-        'subinc_chi_edu_colleges_val_label2
-        '
-        Me.subinc_chi_edu_colleges_val_label2.AutoSize = True
-        Me.subinc_chi_edu_colleges_val_label2.Location = New System.Drawing.Point(620, 3)
-        Me.subinc_chi_edu_colleges_val_label2.Name = "subinc_chi_edu_colleges_val_label2"
-        Me.subinc_chi_edu_colleges_val_label2.Size = New System.Drawing.Size(100, 12)
-        Me.subinc_chi_edu_colleges_val_label2.TabIndex = 6
-        Me.subinc_chi_edu_colleges_val_label2.Text = "大学等"
-        '
-        'subinc_chi_edu_college_val_det_btn2
-        '
-        Me.subinc_chi_edu_college_val_det_btn2.Location = New System.Drawing.Point(570, 18)
-        Me.subinc_chi_edu_college_val_det_btn2.Name = "subinc_chi_edu_college_val_det_btn2"
-        Me.subinc_chi_edu_college_val_det_btn2.Size = New System.Drawing.Size(40, 21)
-        Me.subinc_chi_edu_college_val_det_btn2.TabIndex = 7
-        Me.subinc_chi_edu_college_val_det_btn2.Text = "詳細"
-        Me.subinc_chi_edu_college_val_det_btn2.UseVisualStyleBackColor = True
-        '
-        'subinc_chi_edu_college_val_label2
-        '
-        Me.subinc_chi_edu_college_val_label2.AutoSize = True
-        Me.subinc_chi_edu_college_val_label2.Location = New System.Drawing.Point(510, 3)
-        Me.subinc_chi_edu_college_val_label2.Name = "subinc_chi_edu_college_val_label2"
-        Me.subinc_chi_edu_college_val_label2.Size = New System.Drawing.Size(100, 12)
-        Me.subinc_chi_edu_college_val_label2.TabIndex = 8
-        Me.subinc_chi_edu_college_val_label2.Text = "大学"
-        '
-        'subinc_chi_edu_high_val_det_btn2
-        '
-        Me.subinc_chi_edu_high_val_det_btn2.Location = New System.Drawing.Point(460, 18)
-        Me.subinc_chi_edu_high_val_det_btn2.Name = "subinc_chi_edu_high_val_det_btn2"
-        Me.subinc_chi_edu_high_val_det_btn2.Size = New System.Drawing.Size(40, 21)
-        Me.subinc_chi_edu_high_val_det_btn2.TabIndex = 9
-        Me.subinc_chi_edu_high_val_det_btn2.Text = "詳細"
-        Me.subinc_chi_edu_high_val_det_btn2.UseVisualStyleBackColor = True
-        '
-        'subinc_chi_edu_high_val_label2
-        '
-        Me.subinc_chi_edu_high_val_label2.AutoSize = True
-        Me.subinc_chi_edu_high_val_label2.Location = New System.Drawing.Point(400, 3)
-        Me.subinc_chi_edu_high_val_label2.Name = "subinc_chi_edu_high_val_label2"
-        Me.subinc_chi_edu_high_val_label2.Size = New System.Drawing.Size(100, 12)
-        Me.subinc_chi_edu_high_val_label2.TabIndex = 10
-        Me.subinc_chi_edu_high_val_label2.Text = "高校"
-        '
-        'subinc_chi_edu_mid_val_det_btn2
-        '
-        Me.subinc_chi_edu_mid_val_det_btn2.Location = New System.Drawing.Point(350, 18)
-        Me.subinc_chi_edu_mid_val_det_btn2.Name = "subinc_chi_edu_mid_val_det_btn2"
-        Me.subinc_chi_edu_mid_val_det_btn2.Size = New System.Drawing.Size(40, 21)
-        Me.subinc_chi_edu_mid_val_det_btn2.TabIndex = 11
-        Me.subinc_chi_edu_mid_val_det_btn2.Text = "詳細"
-        Me.subinc_chi_edu_mid_val_det_btn2.UseVisualStyleBackColor = True
-        '
-        'subinc_chi_edu_mid_val_label2
-        '
-        Me.subinc_chi_edu_mid_val_label2.AutoSize = True
-        Me.subinc_chi_edu_mid_val_label2.Location = New System.Drawing.Point(290, 3)
-        Me.subinc_chi_edu_mid_val_label2.Name = "subinc_chi_edu_mid_val_label2"
-        Me.subinc_chi_edu_mid_val_label2.Size = New System.Drawing.Size(100, 12)
-        Me.subinc_chi_edu_mid_val_label2.TabIndex = 12
-        Me.subinc_chi_edu_mid_val_label2.Text = "中学校"
-        '
-        'subinc_chi_edu_ele_val_det_btn2
-        '
-        Me.subinc_chi_edu_ele_val_det_btn2.Location = New System.Drawing.Point(240, 18)
-        Me.subinc_chi_edu_ele_val_det_btn2.Name = "subinc_chi_edu_ele_val_det_btn2"
-        Me.subinc_chi_edu_ele_val_det_btn2.Size = New System.Drawing.Size(40, 21)
-        Me.subinc_chi_edu_ele_val_det_btn2.TabIndex = 13
-        Me.subinc_chi_edu_ele_val_det_btn2.Text = "詳細"
-        Me.subinc_chi_edu_ele_val_det_btn2.UseVisualStyleBackColor = True
-        '
-        'subinc_chi_edu_ele_val_label2
-        '
-        Me.subinc_chi_edu_ele_val_label2.AutoSize = True
-        Me.subinc_chi_edu_ele_val_label2.Location = New System.Drawing.Point(180, 3)
-        Me.subinc_chi_edu_ele_val_label2.Name = "subinc_chi_edu_ele_val_label2"
-        Me.subinc_chi_edu_ele_val_label2.Size = New System.Drawing.Size(100, 12)
-        Me.subinc_chi_edu_ele_val_label2.TabIndex = 14
-        Me.subinc_chi_edu_ele_val_label2.Text = "小学校"
-        '
-        'subinc_chi_edu_kind_val_det_btn2
-        '
-        Me.subinc_chi_edu_kind_val_det_btn2.Location = New System.Drawing.Point(130, 18)
-        Me.subinc_chi_edu_kind_val_det_btn2.Name = "subinc_chi_edu_kind_val_det_btn2"
-        Me.subinc_chi_edu_kind_val_det_btn2.Size = New System.Drawing.Size(40, 21)
-        Me.subinc_chi_edu_kind_val_det_btn2.TabIndex = 15
-        Me.subinc_chi_edu_kind_val_det_btn2.Text = "詳細"
-        Me.subinc_chi_edu_kind_val_det_btn2.UseVisualStyleBackColor = True
-        '
-        'subinc_chi_edu_kind_val_label2
-        '
-        Me.subinc_chi_edu_kind_val_label2.AutoSize = True
-        Me.subinc_chi_edu_kind_val_label2.Location = New System.Drawing.Point(70, 3)
-        Me.subinc_chi_edu_kind_val_label2.Name = "subinc_chi_edu_kind_val_label2"
-        Me.subinc_chi_edu_kind_val_label2.Size = New System.Drawing.Size(100, 12)
-        Me.subinc_chi_edu_kind_val_label2.TabIndex = 16
-        Me.subinc_chi_edu_kind_val_label2.Text = "幼稚園"
-        '
-        'subinc_chi_edu_school_val_label2
-        '
-        Me.subinc_chi_edu_school_val_label2.AutoSize = True
-        Me.subinc_chi_edu_school_val_label2.Location = New System.Drawing.Point(5, 24)
-        Me.subinc_chi_edu_school_val_label2.Name = "subinc_chi_edu_school_val_label2"
-        Me.subinc_chi_edu_school_val_label2.Size = New System.Drawing.Size(60, 12)
-        Me.subinc_chi_edu_school_val_label2.TabIndex = 17
-        Me.subinc_chi_edu_school_val_label2.Text = "教育費"
-        '
-        'subinc_chi_edu_school_test_val_btn2
-        '
-        Me.subinc_chi_edu_school_test_val_btn2.Location = New System.Drawing.Point(620, 17)
-        Me.subinc_chi_edu_school_test_val_btn2.Name = "subinc_chi_edu_school_test_val_btn2"
-        Me.subinc_chi_edu_school_test_val_btn2.Size = New System.Drawing.Size(100, 23)
-        Me.subinc_chi_edu_school_test_val_btn2.TabIndex = 18
-        Me.subinc_chi_edu_school_test_val_btn2.Text = "教育費参考資料"
-        Me.subinc_chi_edu_school_test_val_btn2.UseVisualStyleBackColor = True
-        '
-        'subinc_chi_edu_school_type_panel2
-        '
-        Me.subinc_chi_edu_school_type_panel2.Controls.Add(Me.subinc_chi_edu_area_mno2)
-        Me.subinc_chi_edu_school_type_panel2.Controls.Add(Me.subinc_chi_edu_area_label2)
-        Me.subinc_chi_edu_school_type_panel2.Controls.Add(Me.subinc_chi_edu_study_mno2)
-        Me.subinc_chi_edu_school_type_panel2.Controls.Add(Me.subinc_chi_edu_colleges_label2)
-        Me.subinc_chi_edu_school_type_panel2.Controls.Add(Me.subinc_chi_edu_college_mno2)
-        Me.subinc_chi_edu_school_type_panel2.Controls.Add(Me.subinc_chi_edu_high_school_mno2)
-        Me.subinc_chi_edu_school_type_panel2.Controls.Add(Me.subinc_chi_edu_mid_school_mno2)
-        Me.subinc_chi_edu_school_type_panel2.Controls.Add(Me.subinc_chi_edu_ele_school_mno2)
-        Me.subinc_chi_edu_school_type_panel2.Controls.Add(Me.subinc_chi_edu_kind_school_mno2)
-        Me.subinc_chi_edu_school_type_panel2.Controls.Add(Me.subinc_chi_edu_school_type_label2)
-        Me.subinc_chi_edu_school_type_panel2.Controls.Add(Me.subinc_chi_edu_college_label2)
-        Me.subinc_chi_edu_school_type_panel2.Controls.Add(Me.subinc_chi_edu_high_school_label2)
-        Me.subinc_chi_edu_school_type_panel2.Controls.Add(Me.subinc_chi_edu_mid_school_label2)
-        Me.subinc_chi_edu_school_type_panel2.Controls.Add(Me.subinc_chi_edu_ele_school_label2)
-        Me.subinc_chi_edu_school_type_panel2.Controls.Add(Me.subinc_chi_edu_kind_school_label2)
-        Me.subinc_chi_edu_school_type_panel2.Location = New System.Drawing.Point(3, 26)
-        Me.subinc_chi_edu_school_type_panel2.Name = "subinc_chi_edu_school_type_panel2"
-        Me.subinc_chi_edu_school_type_panel2.Size = New System.Drawing.Size(941, 46)
-        Me.subinc_chi_edu_school_type_panel2.TabIndex = 10
-        '
-        'subinc_chi_edu_area_mno2
-        '
-        Me.subinc_chi_edu_area_mno2.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl4_2BindingSource, "area_mno", True))
-        Me.subinc_chi_edu_area_mno2.DataSource = Me.Areamst14BindingSource
-        Me.subinc_chi_edu_area_mno2.DisplayMember = "area_name"
-        Me.subinc_chi_edu_area_mno2.FormattingEnabled = True
-        Me.subinc_chi_edu_area_mno2.Location = New System.Drawing.Point(730, 19)
-        Me.subinc_chi_edu_area_mno2.Name = "subinc_chi_edu_area_mno2"
-        Me.subinc_chi_edu_area_mno2.Size = New System.Drawing.Size(100, 20)
-        Me.subinc_chi_edu_area_mno2.TabIndex = 0
-        Me.subinc_chi_edu_area_mno2.ValueMember = "area_name"
-        '
-        'subinc_chi_edu_area_label2
-        '
-        Me.subinc_chi_edu_area_label2.AutoSize = True
-        Me.subinc_chi_edu_area_label2.Location = New System.Drawing.Point(730, 3)
-        Me.subinc_chi_edu_area_label2.Name = "subinc_chi_edu_area_label2"
-        Me.subinc_chi_edu_area_label2.Size = New System.Drawing.Size(100, 12)
-        Me.subinc_chi_edu_area_label2.TabIndex = 1
-        Me.subinc_chi_edu_area_label2.Text = "住まい"
-        '
-        'subinc_chi_edu_study_mno2
-        '
-        Me.subinc_chi_edu_study_mno2.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl4_2BindingSource, "study_mno", True))
-        Me.subinc_chi_edu_study_mno2.DataSource = Me.Studymst14BindingSource
-        Me.subinc_chi_edu_study_mno2.DisplayMember = "study_name"
-        Me.subinc_chi_edu_study_mno2.FormattingEnabled = True
-        Me.subinc_chi_edu_study_mno2.Location = New System.Drawing.Point(620, 19)
-        Me.subinc_chi_edu_study_mno2.Name = "subinc_chi_edu_study_mno2"
-        Me.subinc_chi_edu_study_mno2.Size = New System.Drawing.Size(100, 20)
-        Me.subinc_chi_edu_study_mno2.TabIndex = 2
-        Me.subinc_chi_edu_study_mno2.ValueMember = "study_name"
-        '
-        'subinc_chi_edu_colleges_label2
-        '
-        Me.subinc_chi_edu_colleges_label2.AutoSize = True
-        Me.subinc_chi_edu_colleges_label2.Location = New System.Drawing.Point(620, 3)
-        Me.subinc_chi_edu_colleges_label2.Name = "subinc_chi_edu_colleges_label2"
-        Me.subinc_chi_edu_colleges_label2.Size = New System.Drawing.Size(100, 12)
-        Me.subinc_chi_edu_colleges_label2.TabIndex = 3
-        Me.subinc_chi_edu_colleges_label2.Text = "学部"
-        '
-        'subinc_chi_edu_college_mno2
-        '
-        Me.subinc_chi_edu_college_mno2.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl4_2BindingSource, "collenge_mno", True))
-        Me.subinc_chi_edu_college_mno2.DataSource = Me.Collengemst14BindingSource
-        Me.subinc_chi_edu_college_mno2.DisplayMember = "collenge_name"
-        Me.subinc_chi_edu_college_mno2.FormattingEnabled = True
-        Me.subinc_chi_edu_college_mno2.Location = New System.Drawing.Point(510, 19)
-        Me.subinc_chi_edu_college_mno2.Name = "subinc_chi_edu_college_mno2"
-        Me.subinc_chi_edu_college_mno2.Size = New System.Drawing.Size(100, 20)
-        Me.subinc_chi_edu_college_mno2.TabIndex = 4
-        Me.subinc_chi_edu_college_mno2.ValueMember = "collenge_name"
-        '
-        'subinc_chi_edu_high_school_mno2
-        '
-        Me.subinc_chi_edu_high_school_mno2.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl4_2BindingSource, "high_school_mno", True))
-        Me.subinc_chi_edu_high_school_mno2.DataSource = Me.Schoolmstsi1BindingSource
-        Me.subinc_chi_edu_high_school_mno2.DisplayMember = "school_name"
-        Me.subinc_chi_edu_high_school_mno2.FormattingEnabled = True
-        Me.subinc_chi_edu_high_school_mno2.Location = New System.Drawing.Point(400, 19)
-        Me.subinc_chi_edu_high_school_mno2.Name = "subinc_chi_edu_high_school_mno2"
-        Me.subinc_chi_edu_high_school_mno2.Size = New System.Drawing.Size(100, 20)
-        Me.subinc_chi_edu_high_school_mno2.TabIndex = 5
-        Me.subinc_chi_edu_high_school_mno2.ValueMember = "school_name"
-        '
-        'subinc_chi_edu_mid_school_mno2
-        '
-        Me.subinc_chi_edu_mid_school_mno2.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl4_2BindingSource, "mid_school_mno", True))
-        Me.subinc_chi_edu_mid_school_mno2.DataSource = Me.Schoolmstsi11BindingSource
-        Me.subinc_chi_edu_mid_school_mno2.DisplayMember = "school_name"
-        Me.subinc_chi_edu_mid_school_mno2.FormattingEnabled = True
-        Me.subinc_chi_edu_mid_school_mno2.Location = New System.Drawing.Point(290, 19)
-        Me.subinc_chi_edu_mid_school_mno2.Name = "subinc_chi_edu_mid_school_mno2"
-        Me.subinc_chi_edu_mid_school_mno2.Size = New System.Drawing.Size(100, 20)
-        Me.subinc_chi_edu_mid_school_mno2.TabIndex = 6
-        Me.subinc_chi_edu_mid_school_mno2.ValueMember = "school_name"
-        '
-        'subinc_chi_edu_ele_school_mno2
-        '
-        Me.subinc_chi_edu_ele_school_mno2.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl4_2BindingSource, "ele_school_mno", True))
-        Me.subinc_chi_edu_ele_school_mno2.DataSource = Me.Schoolmstsi12BindingSource
-        Me.subinc_chi_edu_ele_school_mno2.DisplayMember = "school_name"
-        Me.subinc_chi_edu_ele_school_mno2.FormattingEnabled = True
-        Me.subinc_chi_edu_ele_school_mno2.Location = New System.Drawing.Point(180, 19)
-        Me.subinc_chi_edu_ele_school_mno2.Name = "subinc_chi_edu_ele_school_mno2"
-        Me.subinc_chi_edu_ele_school_mno2.Size = New System.Drawing.Size(100, 20)
-        Me.subinc_chi_edu_ele_school_mno2.TabIndex = 7
-        Me.subinc_chi_edu_ele_school_mno2.ValueMember = "school_name"
-        '
-        'subinc_chi_edu_kind_school_mno2
-        '
-        Me.subinc_chi_edu_kind_school_mno2.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl4_2BindingSource, "kind_school_mno", True))
-        Me.subinc_chi_edu_kind_school_mno2.DataSource = Me.Schoolmstsi13BindingSource
-        Me.subinc_chi_edu_kind_school_mno2.DisplayMember = "school_name"
-        Me.subinc_chi_edu_kind_school_mno2.FormattingEnabled = True
-        Me.subinc_chi_edu_kind_school_mno2.Location = New System.Drawing.Point(70, 19)
-        Me.subinc_chi_edu_kind_school_mno2.Name = "subinc_chi_edu_kind_school_mno2"
-        Me.subinc_chi_edu_kind_school_mno2.Size = New System.Drawing.Size(100, 20)
-        Me.subinc_chi_edu_kind_school_mno2.TabIndex = 8
-        Me.subinc_chi_edu_kind_school_mno2.ValueMember = "school_name"
-        '
-        'subinc_chi_edu_school_type_label2
-        '
-        Me.subinc_chi_edu_school_type_label2.AutoSize = True
-        Me.subinc_chi_edu_school_type_label2.Location = New System.Drawing.Point(5, 24)
-        Me.subinc_chi_edu_school_type_label2.Name = "subinc_chi_edu_school_type_label2"
-        Me.subinc_chi_edu_school_type_label2.Size = New System.Drawing.Size(60, 12)
-        Me.subinc_chi_edu_school_type_label2.TabIndex = 9
-        Me.subinc_chi_edu_school_type_label2.Text = "学校種別"
-        '
-        'subinc_chi_edu_college_label2
-        '
-        Me.subinc_chi_edu_college_label2.AutoSize = True
-        Me.subinc_chi_edu_college_label2.Location = New System.Drawing.Point(510, 3)
-        Me.subinc_chi_edu_college_label2.Name = "subinc_chi_edu_college_label2"
-        Me.subinc_chi_edu_college_label2.Size = New System.Drawing.Size(100, 12)
-        Me.subinc_chi_edu_college_label2.TabIndex = 10
-        Me.subinc_chi_edu_college_label2.Text = "大学"
-        '
-        'subinc_chi_edu_high_school_label2
-        '
-        Me.subinc_chi_edu_high_school_label2.AutoSize = True
-        Me.subinc_chi_edu_high_school_label2.Location = New System.Drawing.Point(400, 3)
-        Me.subinc_chi_edu_high_school_label2.Name = "subinc_chi_edu_high_school_label2"
-        Me.subinc_chi_edu_high_school_label2.Size = New System.Drawing.Size(100, 12)
-        Me.subinc_chi_edu_high_school_label2.TabIndex = 11
-        Me.subinc_chi_edu_high_school_label2.Text = "高校"
-        '
-        'subinc_chi_edu_mid_school_label2
-        '
-        Me.subinc_chi_edu_mid_school_label2.AutoSize = True
-        Me.subinc_chi_edu_mid_school_label2.Location = New System.Drawing.Point(290, 3)
-        Me.subinc_chi_edu_mid_school_label2.Name = "subinc_chi_edu_mid_school_label2"
-        Me.subinc_chi_edu_mid_school_label2.Size = New System.Drawing.Size(100, 12)
-        Me.subinc_chi_edu_mid_school_label2.TabIndex = 12
-        Me.subinc_chi_edu_mid_school_label2.Text = "中学校"
-        '
-        'subinc_chi_edu_ele_school_label2
-        '
-        Me.subinc_chi_edu_ele_school_label2.AutoSize = True
-        Me.subinc_chi_edu_ele_school_label2.Location = New System.Drawing.Point(180, 3)
-        Me.subinc_chi_edu_ele_school_label2.Name = "subinc_chi_edu_ele_school_label2"
-        Me.subinc_chi_edu_ele_school_label2.Size = New System.Drawing.Size(100, 12)
-        Me.subinc_chi_edu_ele_school_label2.TabIndex = 13
-        Me.subinc_chi_edu_ele_school_label2.Text = "小学校"
-        '
-        'subinc_chi_edu_kind_school_label2
-        '
-        Me.subinc_chi_edu_kind_school_label2.AutoSize = True
-        Me.subinc_chi_edu_kind_school_label2.Location = New System.Drawing.Point(70, 3)
-        Me.subinc_chi_edu_kind_school_label2.Name = "subinc_chi_edu_kind_school_label2"
-        Me.subinc_chi_edu_kind_school_label2.Size = New System.Drawing.Size(100, 12)
-        Me.subinc_chi_edu_kind_school_label2.TabIndex = 14
-        Me.subinc_chi_edu_kind_school_label2.Text = "幼稚園"
-        '
-        'subinc_chi_edu_all_val_panel2
-        '
-        Me.subinc_chi_edu_all_val_panel2.Controls.Add(Me.subinc_chi_edu_all_upval_label2)
-        Me.subinc_chi_edu_all_val_panel2.Controls.Add(Me.subinc_chi_edu_all_vals_label2)
-        Me.subinc_chi_edu_all_val_panel2.Location = New System.Drawing.Point(851, 74)
-        Me.subinc_chi_edu_all_val_panel2.Name = "subinc_chi_edu_all_val_panel2"
-        Me.subinc_chi_edu_all_val_panel2.Size = New System.Drawing.Size(91, 46)
-        Me.subinc_chi_edu_all_val_panel2.TabIndex = 11
-        '
-        'subinc_chi_edu_all_upval_label2
-        '
-        Me.subinc_chi_edu_all_upval_label2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_2BindingSource, "upall_val", True))
-        Me.subinc_chi_edu_all_upval_label2.Location = New System.Drawing.Point(3, 30)
-        Me.subinc_chi_edu_all_upval_label2.Name = "subinc_chi_edu_all_upval_label2"
-        Me.subinc_chi_edu_all_upval_label2.Size = New System.Drawing.Size(80, 12)
-        Me.subinc_chi_edu_all_upval_label2.TabIndex = 0
-        '
-        'subinc_chi_edu_all_vals_label2
-        '
-        Me.subinc_chi_edu_all_vals_label2.AutoSize = True
-        Me.subinc_chi_edu_all_vals_label2.Location = New System.Drawing.Point(3, 3)
-        Me.subinc_chi_edu_all_vals_label2.Name = "subinc_chi_edu_all_vals_label2"
-        Me.subinc_chi_edu_all_vals_label2.Size = New System.Drawing.Size(60, 12)
-        Me.subinc_chi_edu_all_vals_label2.TabIndex = 1
-        Me.subinc_chi_edu_all_vals_label2.Text = "合計金額"
-        '
-        'subinc_chi_edu1
-        '
-        Me.subinc_chi_edu1.Controls.Add(Me.subinc_chi_edu_grade_label1)
-        Me.subinc_chi_edu1.Controls.Add(Me.subinc_chi_edu_year_label1)
-        Me.subinc_chi_edu1.Controls.Add(Me.subinc_chi_edu_year_text1)
-        Me.subinc_chi_edu1.Controls.Add(Me.subinc_chi_edu_status_label1)
-        Me.subinc_chi_edu1.Controls.Add(Me.subinc_chi_edu_status_combo1)
-        Me.subinc_chi_edu1.Controls.Add(Me.subinc_chi_edu_fs_age_label1)
-        Me.subinc_chi_edu1.Controls.Add(Me.subinc_chi_edu_age_label1)
-        Me.subinc_chi_edu1.Controls.Add(Me.subinc_chi_edu_fsno_label1)
-        Me.subinc_chi_edu1.Controls.Add(Me.subinc_chi_edu_fsno_text1)
-        Me.subinc_chi_edu1.Controls.Add(Me.subinc_chi_edu_school_val_panel1)
-        Me.subinc_chi_edu1.Controls.Add(Me.subinc_chi_edu_school_type_panel1)
-        Me.subinc_chi_edu1.Controls.Add(Me.subinc_chi_edu_all_val_panel1)
-        Me.subinc_chi_edu1.Location = New System.Drawing.Point(6, 934)
-        Me.subinc_chi_edu1.Name = "subinc_chi_edu1"
-        Me.subinc_chi_edu1.Size = New System.Drawing.Size(951, 124)
-        Me.subinc_chi_edu1.TabIndex = 9
-        '
-        'subinc_chi_edu_grade_label1
-        '
-        Me.subinc_chi_edu_grade_label1.AutoSize = True
-        Me.subinc_chi_edu_grade_label1.Location = New System.Drawing.Point(413, 8)
-        Me.subinc_chi_edu_grade_label1.Name = "subinc_chi_edu_grade_label1"
-        Me.subinc_chi_edu_grade_label1.Size = New System.Drawing.Size(30, 12)
-        Me.subinc_chi_edu_grade_label1.TabIndex = 0
-        Me.subinc_chi_edu_grade_label1.Text = "年生"
-        '
-        'subinc_chi_edu_year_label1
-        '
-        Me.subinc_chi_edu_year_label1.AutoSize = True
-        Me.subinc_chi_edu_year_label1.Location = New System.Drawing.Point(351, 8)
-        Me.subinc_chi_edu_year_label1.Name = "subinc_chi_edu_year_label1"
-        Me.subinc_chi_edu_year_label1.Size = New System.Drawing.Size(30, 12)
-        Me.subinc_chi_edu_year_label1.TabIndex = 1
-        Me.subinc_chi_edu_year_label1.Text = "学年"
-        '
-        'subinc_chi_edu_year_text1
-        '
-        Me.subinc_chi_edu_year_text1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_1BindingSource, "sch_status_grade", True))
-        Me.subinc_chi_edu_year_text1.Location = New System.Drawing.Point(387, 8)
-        Me.subinc_chi_edu_year_text1.Name = "subinc_chi_edu_year_text1"
-        Me.subinc_chi_edu_year_text1.Size = New System.Drawing.Size(20, 12)
-        Me.subinc_chi_edu_year_text1.TabIndex = 2
-        '
-        'subinc_chi_edu_status_label1
-        '
-        Me.subinc_chi_edu_status_label1.AutoSize = True
-        Me.subinc_chi_edu_status_label1.Location = New System.Drawing.Point(229, 8)
-        Me.subinc_chi_edu_status_label1.Name = "subinc_chi_edu_status_label1"
-        Me.subinc_chi_edu_status_label1.Size = New System.Drawing.Size(50, 12)
-        Me.subinc_chi_edu_status_label1.TabIndex = 3
-        Me.subinc_chi_edu_status_label1.Text = "就学状況"
-        '
-        'subinc_chi_edu_status_combo1
-        '
-        Me.subinc_chi_edu_status_combo1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_1BindingSource, "sch_status_mno", True))
-        Me.subinc_chi_edu_status_combo1.Location = New System.Drawing.Point(285, 8)
-        Me.subinc_chi_edu_status_combo1.Name = "subinc_chi_edu_status_combo1"
-        Me.subinc_chi_edu_status_combo1.Size = New System.Drawing.Size(60, 12)
-        Me.subinc_chi_edu_status_combo1.TabIndex = 4
-        '
-        'subinc_chi_edu_fs_age_label1
-        '
-        Me.subinc_chi_edu_fs_age_label1.AutoSize = True
-        Me.subinc_chi_edu_fs_age_label1.Location = New System.Drawing.Point(183, 8)
-        Me.subinc_chi_edu_fs_age_label1.Name = "subinc_chi_edu_fs_age_label1"
-        Me.subinc_chi_edu_fs_age_label1.Size = New System.Drawing.Size(40, 12)
-        Me.subinc_chi_edu_fs_age_label1.TabIndex = 5
-        '
-        'subinc_chi_edu_age_label1
-        '
-        Me.subinc_chi_edu_age_label1.AutoSize = True
-        Me.subinc_chi_edu_age_label1.Location = New System.Drawing.Point(147, 8)
-        Me.subinc_chi_edu_age_label1.Name = "subinc_chi_edu_age_label1"
-        Me.subinc_chi_edu_age_label1.Size = New System.Drawing.Size(30, 12)
-        Me.subinc_chi_edu_age_label1.TabIndex = 6
-        Me.subinc_chi_edu_age_label1.Text = "年齢"
-        '
-        'subinc_chi_edu_fsno_label1
-        '
-        Me.subinc_chi_edu_fsno_label1.AutoSize = True
-        Me.subinc_chi_edu_fsno_label1.Location = New System.Drawing.Point(5, 8)
-        Me.subinc_chi_edu_fsno_label1.Name = "subinc_chi_edu_fsno_label1"
-        Me.subinc_chi_edu_fsno_label1.Size = New System.Drawing.Size(40, 12)
-        Me.subinc_chi_edu_fsno_label1.TabIndex = 7
-        Me.subinc_chi_edu_fsno_label1.Text = "お子様"
-        '
-        'subinc_chi_edu_fsno_text1
-        '
-        Me.subinc_chi_edu_fsno_text1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_1BindingSource, "child_edu_fs_no", True))
-        Me.subinc_chi_edu_fsno_text1.Location = New System.Drawing.Point(51, 8)
-        Me.subinc_chi_edu_fsno_text1.Name = "subinc_chi_edu_fsno_text1"
-        Me.subinc_chi_edu_fsno_text1.Size = New System.Drawing.Size(90, 12)
-        Me.subinc_chi_edu_fsno_text1.TabIndex = 8
-        '
-        'subinc_chi_edu_school_val_panel1
-        '
-        Me.subinc_chi_edu_school_val_panel1.Controls.Add(Me.subinc_chi_edu_all_val_label1)
-        Me.subinc_chi_edu_school_val_panel1.Controls.Add(Me.subinc_chi_edu_ele_school_val1)
-        Me.subinc_chi_edu_school_val_panel1.Controls.Add(Me.subinc_chi_edu_high_school_val1)
-        Me.subinc_chi_edu_school_val_panel1.Controls.Add(Me.subinc_chi_edu_mid_school_val1)
-        Me.subinc_chi_edu_school_val_panel1.Controls.Add(Me.subinc_chi_edu_college_school_val1)
-        Me.subinc_chi_edu_school_val_panel1.Controls.Add(Me.subinc_chi_edu_kind_school_val1)
-        Me.subinc_chi_edu_school_val_panel1.Controls.Add(Me.subinc_chi_edu_colleges_val_label1)
-        Me.subinc_chi_edu_school_val_panel1.Controls.Add(Me.subinc_chi_edu_college_val_det_btn1)
-        Me.subinc_chi_edu_school_val_panel1.Controls.Add(Me.subinc_chi_edu_college_val_label1)
-        Me.subinc_chi_edu_school_val_panel1.Controls.Add(Me.subinc_chi_edu_high_val_det_btn1)
-        Me.subinc_chi_edu_school_val_panel1.Controls.Add(Me.subinc_chi_edu_high_val_label1)
-        Me.subinc_chi_edu_school_val_panel1.Controls.Add(Me.subinc_chi_edu_mid_val_det_btn1)
-        Me.subinc_chi_edu_school_val_panel1.Controls.Add(Me.subinc_chi_edu_mid_val_label1)
-        Me.subinc_chi_edu_school_val_panel1.Controls.Add(Me.subinc_chi_edu_ele_val_det_btn1)
-        Me.subinc_chi_edu_school_val_panel1.Controls.Add(Me.subinc_chi_edu_ele_val_label1)
-        Me.subinc_chi_edu_school_val_panel1.Controls.Add(Me.subinc_chi_edu_kind_val_det_btn1)
-        Me.subinc_chi_edu_school_val_panel1.Controls.Add(Me.subinc_chi_edu_kind_val_label1)
-        Me.subinc_chi_edu_school_val_panel1.Controls.Add(Me.subinc_chi_edu_school_val_label1)
-        Me.subinc_chi_edu_school_val_panel1.Controls.Add(Me.subinc_chi_edu_school_test_val_btn1)
-        Me.subinc_chi_edu_school_val_panel1.Location = New System.Drawing.Point(3, 74)
-        Me.subinc_chi_edu_school_val_panel1.Name = "subinc_chi_edu_school_val_panel1"
-        Me.subinc_chi_edu_school_val_panel1.Size = New System.Drawing.Size(845, 46)
-        Me.subinc_chi_edu_school_val_panel1.TabIndex = 9
-        '
-        'subinc_chi_edu_all_val_label1
-        '
-        Me.subinc_chi_edu_all_val_label1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_1BindingSource, "all_val", True))
-        Me.subinc_chi_edu_all_val_label1.Location = New System.Drawing.Point(3, 17)
-        Me.subinc_chi_edu_all_val_label1.Name = "subinc_chi_edu_all_val_label1"
-        Me.subinc_chi_edu_all_val_label1.Size = New System.Drawing.Size(80, 12)
-        Me.subinc_chi_edu_all_val_label1.TabIndex = 0
-        '
-        'subinc_chi_edu_ele_school_val1
-        '
-        Me.subinc_chi_edu_ele_school_val1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_1BindingSource, "ele_school_val", True))
-        Me.subinc_chi_edu_ele_school_val1.Location = New System.Drawing.Point(180, 19)
-        Me.subinc_chi_edu_ele_school_val1.Name = "subinc_chi_edu_ele_school_val1"
-        Me.subinc_chi_edu_ele_school_val1.Size = New System.Drawing.Size(58, 19)
-        Me.subinc_chi_edu_ele_school_val1.TabIndex = 1
-        '
-        'subinc_chi_edu_high_school_val1
-        '
-        Me.subinc_chi_edu_high_school_val1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_1BindingSource, "high_school_val", True))
-        Me.subinc_chi_edu_high_school_val1.Location = New System.Drawing.Point(400, 19)
-        Me.subinc_chi_edu_high_school_val1.Name = "subinc_chi_edu_high_school_val1"
-        Me.subinc_chi_edu_high_school_val1.Size = New System.Drawing.Size(58, 19)
-        Me.subinc_chi_edu_high_school_val1.TabIndex = 2
-        '
-        'subinc_chi_edu_mid_school_val1
-        '
-        Me.subinc_chi_edu_mid_school_val1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_1BindingSource, "mid_school_val", True))
-        Me.subinc_chi_edu_mid_school_val1.Location = New System.Drawing.Point(290, 19)
-        Me.subinc_chi_edu_mid_school_val1.Name = "subinc_chi_edu_mid_school_val1"
-        Me.subinc_chi_edu_mid_school_val1.Size = New System.Drawing.Size(58, 19)
-        Me.subinc_chi_edu_mid_school_val1.TabIndex = 3
-        '
-        'subinc_chi_edu_college_school_val1
-        '
-        Me.subinc_chi_edu_college_school_val1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_1BindingSource, "univ_school_val", True))
-        Me.subinc_chi_edu_college_school_val1.Location = New System.Drawing.Point(510, 19)
-        Me.subinc_chi_edu_college_school_val1.Name = "subinc_chi_edu_college_school_val1"
-        Me.subinc_chi_edu_college_school_val1.Size = New System.Drawing.Size(58, 19)
-        Me.subinc_chi_edu_college_school_val1.TabIndex = 4
-        '
-        'subinc_chi_edu_kind_school_val1
-        '
-        Me.subinc_chi_edu_kind_school_val1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_1BindingSource, "kind_school_val", True))
-        Me.subinc_chi_edu_kind_school_val1.Location = New System.Drawing.Point(70, 19)
-        Me.subinc_chi_edu_kind_school_val1.Name = "subinc_chi_edu_kind_school_val1"
-        Me.subinc_chi_edu_kind_school_val1.Size = New System.Drawing.Size(58, 19)
-        Me.subinc_chi_edu_kind_school_val1.TabIndex = 5
-        '
-        'subinc_chi_edu_colleges_val_label1
-        '
-        Me.subinc_chi_edu_colleges_val_label1.AutoSize = True
-        Me.subinc_chi_edu_colleges_val_label1.Location = New System.Drawing.Point(620, 3)
-        Me.subinc_chi_edu_colleges_val_label1.Name = "subinc_chi_edu_colleges_val_label1"
-        Me.subinc_chi_edu_colleges_val_label1.Size = New System.Drawing.Size(100, 12)
-        Me.subinc_chi_edu_colleges_val_label1.TabIndex = 6
-        Me.subinc_chi_edu_colleges_val_label1.Text = "大学等"
-        '
-        'subinc_chi_edu_college_val_det_btn1
-        '
-        Me.subinc_chi_edu_college_val_det_btn1.Location = New System.Drawing.Point(570, 18)
-        Me.subinc_chi_edu_college_val_det_btn1.Name = "subinc_chi_edu_college_val_det_btn1"
-        Me.subinc_chi_edu_college_val_det_btn1.Size = New System.Drawing.Size(40, 21)
-        Me.subinc_chi_edu_college_val_det_btn1.TabIndex = 7
-        Me.subinc_chi_edu_college_val_det_btn1.Text = "詳細"
-        Me.subinc_chi_edu_college_val_det_btn1.UseVisualStyleBackColor = True
-        '
-        'subinc_chi_edu_college_val_label1
-        '
-        Me.subinc_chi_edu_college_val_label1.AutoSize = True
-        Me.subinc_chi_edu_college_val_label1.Location = New System.Drawing.Point(510, 3)
-        Me.subinc_chi_edu_college_val_label1.Name = "subinc_chi_edu_college_val_label1"
-        Me.subinc_chi_edu_college_val_label1.Size = New System.Drawing.Size(100, 12)
-        Me.subinc_chi_edu_college_val_label1.TabIndex = 8
-        Me.subinc_chi_edu_college_val_label1.Text = "大学"
-        '
-        'subinc_chi_edu_high_val_det_btn1
-        '
-        Me.subinc_chi_edu_high_val_det_btn1.Location = New System.Drawing.Point(460, 18)
-        Me.subinc_chi_edu_high_val_det_btn1.Name = "subinc_chi_edu_high_val_det_btn1"
-        Me.subinc_chi_edu_high_val_det_btn1.Size = New System.Drawing.Size(40, 21)
-        Me.subinc_chi_edu_high_val_det_btn1.TabIndex = 9
-        Me.subinc_chi_edu_high_val_det_btn1.Text = "詳細"
-        Me.subinc_chi_edu_high_val_det_btn1.UseVisualStyleBackColor = True
-        '
-        'subinc_chi_edu_high_val_label1
-        '
-        Me.subinc_chi_edu_high_val_label1.AutoSize = True
-        Me.subinc_chi_edu_high_val_label1.Location = New System.Drawing.Point(400, 3)
-        Me.subinc_chi_edu_high_val_label1.Name = "subinc_chi_edu_high_val_label1"
-        Me.subinc_chi_edu_high_val_label1.Size = New System.Drawing.Size(100, 12)
-        Me.subinc_chi_edu_high_val_label1.TabIndex = 10
-        Me.subinc_chi_edu_high_val_label1.Text = "高校"
-        '
-        'subinc_chi_edu_mid_val_det_btn1
-        '
-        Me.subinc_chi_edu_mid_val_det_btn1.Location = New System.Drawing.Point(350, 18)
-        Me.subinc_chi_edu_mid_val_det_btn1.Name = "subinc_chi_edu_mid_val_det_btn1"
-        Me.subinc_chi_edu_mid_val_det_btn1.Size = New System.Drawing.Size(40, 21)
-        Me.subinc_chi_edu_mid_val_det_btn1.TabIndex = 11
-        Me.subinc_chi_edu_mid_val_det_btn1.Text = "詳細"
-        Me.subinc_chi_edu_mid_val_det_btn1.UseVisualStyleBackColor = True
-        '
-        'subinc_chi_edu_mid_val_label1
-        '
-        Me.subinc_chi_edu_mid_val_label1.AutoSize = True
-        Me.subinc_chi_edu_mid_val_label1.Location = New System.Drawing.Point(290, 3)
-        Me.subinc_chi_edu_mid_val_label1.Name = "subinc_chi_edu_mid_val_label1"
-        Me.subinc_chi_edu_mid_val_label1.Size = New System.Drawing.Size(100, 12)
-        Me.subinc_chi_edu_mid_val_label1.TabIndex = 12
-        Me.subinc_chi_edu_mid_val_label1.Text = "中学校"
-        '
-        'subinc_chi_edu_ele_val_det_btn1
-        '
-        Me.subinc_chi_edu_ele_val_det_btn1.Location = New System.Drawing.Point(240, 18)
-        Me.subinc_chi_edu_ele_val_det_btn1.Name = "subinc_chi_edu_ele_val_det_btn1"
-        Me.subinc_chi_edu_ele_val_det_btn1.Size = New System.Drawing.Size(40, 21)
-        Me.subinc_chi_edu_ele_val_det_btn1.TabIndex = 13
-        Me.subinc_chi_edu_ele_val_det_btn1.Text = "詳細"
-        Me.subinc_chi_edu_ele_val_det_btn1.UseVisualStyleBackColor = True
-        '
-        'subinc_chi_edu_ele_val_label1
-        '
-        Me.subinc_chi_edu_ele_val_label1.AutoSize = True
-        Me.subinc_chi_edu_ele_val_label1.Location = New System.Drawing.Point(180, 3)
-        Me.subinc_chi_edu_ele_val_label1.Name = "subinc_chi_edu_ele_val_label1"
-        Me.subinc_chi_edu_ele_val_label1.Size = New System.Drawing.Size(100, 12)
-        Me.subinc_chi_edu_ele_val_label1.TabIndex = 14
-        Me.subinc_chi_edu_ele_val_label1.Text = "小学校"
-        '
-        'subinc_chi_edu_kind_val_det_btn1
-        '
-        Me.subinc_chi_edu_kind_val_det_btn1.Location = New System.Drawing.Point(130, 18)
-        Me.subinc_chi_edu_kind_val_det_btn1.Name = "subinc_chi_edu_kind_val_det_btn1"
-        Me.subinc_chi_edu_kind_val_det_btn1.Size = New System.Drawing.Size(40, 21)
-        Me.subinc_chi_edu_kind_val_det_btn1.TabIndex = 15
-        Me.subinc_chi_edu_kind_val_det_btn1.Text = "詳細"
-        Me.subinc_chi_edu_kind_val_det_btn1.UseVisualStyleBackColor = True
-        '
-        'subinc_chi_edu_kind_val_label1
-        '
-        Me.subinc_chi_edu_kind_val_label1.AutoSize = True
-        Me.subinc_chi_edu_kind_val_label1.Location = New System.Drawing.Point(70, 3)
-        Me.subinc_chi_edu_kind_val_label1.Name = "subinc_chi_edu_kind_val_label1"
-        Me.subinc_chi_edu_kind_val_label1.Size = New System.Drawing.Size(100, 12)
-        Me.subinc_chi_edu_kind_val_label1.TabIndex = 16
-        Me.subinc_chi_edu_kind_val_label1.Text = "幼稚園"
-        '
-        'subinc_chi_edu_school_val_label1
-        '
-        Me.subinc_chi_edu_school_val_label1.AutoSize = True
-        Me.subinc_chi_edu_school_val_label1.Location = New System.Drawing.Point(5, 24)
-        Me.subinc_chi_edu_school_val_label1.Name = "subinc_chi_edu_school_val_label1"
-        Me.subinc_chi_edu_school_val_label1.Size = New System.Drawing.Size(60, 12)
-        Me.subinc_chi_edu_school_val_label1.TabIndex = 17
-        Me.subinc_chi_edu_school_val_label1.Text = "教育費"
-        '
-        'subinc_chi_edu_school_test_val_btn1
-        '
-        Me.subinc_chi_edu_school_test_val_btn1.Location = New System.Drawing.Point(620, 17)
-        Me.subinc_chi_edu_school_test_val_btn1.Name = "subinc_chi_edu_school_test_val_btn1"
-        Me.subinc_chi_edu_school_test_val_btn1.Size = New System.Drawing.Size(100, 23)
-        Me.subinc_chi_edu_school_test_val_btn1.TabIndex = 18
-        Me.subinc_chi_edu_school_test_val_btn1.Text = "教育費参考資料"
-        Me.subinc_chi_edu_school_test_val_btn1.UseVisualStyleBackColor = True
-        '
-        'subinc_chi_edu_school_type_panel1
-        '
-        Me.subinc_chi_edu_school_type_panel1.Controls.Add(Me.subinc_chi_edu_area_mno1)
-        Me.subinc_chi_edu_school_type_panel1.Controls.Add(Me.subinc_chi_edu_area_label1)
-        Me.subinc_chi_edu_school_type_panel1.Controls.Add(Me.subinc_chi_edu_study_mno1)
-        Me.subinc_chi_edu_school_type_panel1.Controls.Add(Me.subinc_chi_edu_colleges_label1)
-        Me.subinc_chi_edu_school_type_panel1.Controls.Add(Me.subinc_chi_edu_college_mno1)
-        Me.subinc_chi_edu_school_type_panel1.Controls.Add(Me.subinc_chi_edu_high_school_mno1)
-        Me.subinc_chi_edu_school_type_panel1.Controls.Add(Me.subinc_chi_edu_mid_school_mno1)
-        Me.subinc_chi_edu_school_type_panel1.Controls.Add(Me.subinc_chi_edu_ele_school_mno1)
-        Me.subinc_chi_edu_school_type_panel1.Controls.Add(Me.subinc_chi_edu_kind_school_mno1)
-        Me.subinc_chi_edu_school_type_panel1.Controls.Add(Me.subinc_chi_edu_school_type_label1)
-        Me.subinc_chi_edu_school_type_panel1.Controls.Add(Me.subinc_chi_edu_college_label1)
-        Me.subinc_chi_edu_school_type_panel1.Controls.Add(Me.subinc_chi_edu_high_school_label1)
-        Me.subinc_chi_edu_school_type_panel1.Controls.Add(Me.subinc_chi_edu_mid_school_label1)
-        Me.subinc_chi_edu_school_type_panel1.Controls.Add(Me.subinc_chi_edu_ele_school_label1)
-        Me.subinc_chi_edu_school_type_panel1.Controls.Add(Me.subinc_chi_edu_kind_school_label1)
-        Me.subinc_chi_edu_school_type_panel1.Location = New System.Drawing.Point(3, 26)
-        Me.subinc_chi_edu_school_type_panel1.Name = "subinc_chi_edu_school_type_panel1"
-        Me.subinc_chi_edu_school_type_panel1.Size = New System.Drawing.Size(941, 46)
-        Me.subinc_chi_edu_school_type_panel1.TabIndex = 10
-        '
-        'subinc_chi_edu_area_mno1
-        '
-        Me.subinc_chi_edu_area_mno1.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl4_1BindingSource, "area_mno", True))
-        Me.subinc_chi_edu_area_mno1.DataSource = Me.Areamst4BindingSource1
-        Me.subinc_chi_edu_area_mno1.DisplayMember = "area_name"
-        Me.subinc_chi_edu_area_mno1.FormattingEnabled = True
-        Me.subinc_chi_edu_area_mno1.Location = New System.Drawing.Point(730, 19)
-        Me.subinc_chi_edu_area_mno1.Name = "subinc_chi_edu_area_mno1"
-        Me.subinc_chi_edu_area_mno1.Size = New System.Drawing.Size(100, 20)
-        Me.subinc_chi_edu_area_mno1.TabIndex = 0
-        Me.subinc_chi_edu_area_mno1.ValueMember = "area_name"
-        '
-        'subinc_chi_edu_area_label1
-        '
-        Me.subinc_chi_edu_area_label1.AutoSize = True
-        Me.subinc_chi_edu_area_label1.Location = New System.Drawing.Point(730, 3)
-        Me.subinc_chi_edu_area_label1.Name = "subinc_chi_edu_area_label1"
-        Me.subinc_chi_edu_area_label1.Size = New System.Drawing.Size(100, 12)
-        Me.subinc_chi_edu_area_label1.TabIndex = 1
-        Me.subinc_chi_edu_area_label1.Text = "住まい"
-        '
-        'subinc_chi_edu_study_mno1
-        '
-        Me.subinc_chi_edu_study_mno1.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl4_1BindingSource, "study_mno", True))
-        Me.subinc_chi_edu_study_mno1.DataSource = Me.Studymst4BindingSource1
-        Me.subinc_chi_edu_study_mno1.DisplayMember = "study_name"
-        Me.subinc_chi_edu_study_mno1.FormattingEnabled = True
-        Me.subinc_chi_edu_study_mno1.Location = New System.Drawing.Point(620, 19)
-        Me.subinc_chi_edu_study_mno1.Name = "subinc_chi_edu_study_mno1"
-        Me.subinc_chi_edu_study_mno1.Size = New System.Drawing.Size(100, 20)
-        Me.subinc_chi_edu_study_mno1.TabIndex = 2
-        Me.subinc_chi_edu_study_mno1.ValueMember = "study_name"
-        '
-        'subinc_chi_edu_colleges_label1
-        '
-        Me.subinc_chi_edu_colleges_label1.AutoSize = True
-        Me.subinc_chi_edu_colleges_label1.Location = New System.Drawing.Point(620, 3)
-        Me.subinc_chi_edu_colleges_label1.Name = "subinc_chi_edu_colleges_label1"
-        Me.subinc_chi_edu_colleges_label1.Size = New System.Drawing.Size(100, 12)
-        Me.subinc_chi_edu_colleges_label1.TabIndex = 3
-        Me.subinc_chi_edu_colleges_label1.Text = "学部"
-        '
-        'subinc_chi_edu_college_mno1
-        '
-        Me.subinc_chi_edu_college_mno1.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl4_1BindingSource, "collenge_mno", True))
-        Me.subinc_chi_edu_college_mno1.DataSource = Me.Collengemst4BindingSource1
-        Me.subinc_chi_edu_college_mno1.DisplayMember = "collenge_name"
-        Me.subinc_chi_edu_college_mno1.FormattingEnabled = True
-        Me.subinc_chi_edu_college_mno1.Location = New System.Drawing.Point(510, 19)
-        Me.subinc_chi_edu_college_mno1.Name = "subinc_chi_edu_college_mno1"
-        Me.subinc_chi_edu_college_mno1.Size = New System.Drawing.Size(100, 20)
-        Me.subinc_chi_edu_college_mno1.TabIndex = 4
-        Me.subinc_chi_edu_college_mno1.ValueMember = "collenge_name"
-        '
-        'subinc_chi_edu_high_school_mno1
-        '
-        Me.subinc_chi_edu_high_school_mno1.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl4_1BindingSource, "high_school_mno", True))
-        Me.subinc_chi_edu_high_school_mno1.DataSource = Me.SchoolmstsiBindingSource
-        Me.subinc_chi_edu_high_school_mno1.DisplayMember = "school_name"
-        Me.subinc_chi_edu_high_school_mno1.FormattingEnabled = True
-        Me.subinc_chi_edu_high_school_mno1.Location = New System.Drawing.Point(400, 19)
-        Me.subinc_chi_edu_high_school_mno1.Name = "subinc_chi_edu_high_school_mno1"
-        Me.subinc_chi_edu_high_school_mno1.Size = New System.Drawing.Size(100, 20)
-        Me.subinc_chi_edu_high_school_mno1.TabIndex = 5
-        Me.subinc_chi_edu_high_school_mno1.ValueMember = "school_name"
-        '
-        'subinc_chi_edu_mid_school_mno1
-        '
-        Me.subinc_chi_edu_mid_school_mno1.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl4_1BindingSource, "mid_school_mno", True))
-        Me.subinc_chi_edu_mid_school_mno1.DataSource = Me.Schoolmstsi1BindingSource1
-        Me.subinc_chi_edu_mid_school_mno1.DisplayMember = "school_name"
-        Me.subinc_chi_edu_mid_school_mno1.FormattingEnabled = True
-        Me.subinc_chi_edu_mid_school_mno1.Location = New System.Drawing.Point(290, 19)
-        Me.subinc_chi_edu_mid_school_mno1.Name = "subinc_chi_edu_mid_school_mno1"
-        Me.subinc_chi_edu_mid_school_mno1.Size = New System.Drawing.Size(100, 20)
-        Me.subinc_chi_edu_mid_school_mno1.TabIndex = 6
-        Me.subinc_chi_edu_mid_school_mno1.ValueMember = "school_name"
-        '
-        'subinc_chi_edu_ele_school_mno1
-        '
-        Me.subinc_chi_edu_ele_school_mno1.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl4_1BindingSource, "ele_school_mno", True))
-        Me.subinc_chi_edu_ele_school_mno1.DataSource = Me.Schoolmstsi2BindingSource1
-        Me.subinc_chi_edu_ele_school_mno1.DisplayMember = "school_name"
-        Me.subinc_chi_edu_ele_school_mno1.FormattingEnabled = True
-        Me.subinc_chi_edu_ele_school_mno1.Location = New System.Drawing.Point(180, 19)
-        Me.subinc_chi_edu_ele_school_mno1.Name = "subinc_chi_edu_ele_school_mno1"
-        Me.subinc_chi_edu_ele_school_mno1.Size = New System.Drawing.Size(100, 20)
-        Me.subinc_chi_edu_ele_school_mno1.TabIndex = 7
-        Me.subinc_chi_edu_ele_school_mno1.ValueMember = "school_name"
-        '
-        'subinc_chi_edu_kind_school_mno1
-        '
-        Me.subinc_chi_edu_kind_school_mno1.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl4_1BindingSource, "kind_school_mno", True))
-        Me.subinc_chi_edu_kind_school_mno1.DataSource = Me.Schoolmstsi3BindingSource1
-        Me.subinc_chi_edu_kind_school_mno1.DisplayMember = "school_name"
-        Me.subinc_chi_edu_kind_school_mno1.FormattingEnabled = True
-        Me.subinc_chi_edu_kind_school_mno1.Location = New System.Drawing.Point(70, 19)
-        Me.subinc_chi_edu_kind_school_mno1.Name = "subinc_chi_edu_kind_school_mno1"
-        Me.subinc_chi_edu_kind_school_mno1.Size = New System.Drawing.Size(100, 20)
-        Me.subinc_chi_edu_kind_school_mno1.TabIndex = 8
-        Me.subinc_chi_edu_kind_school_mno1.ValueMember = "school_name"
-        '
-        'subinc_chi_edu_school_type_label1
-        '
-        Me.subinc_chi_edu_school_type_label1.AutoSize = True
-        Me.subinc_chi_edu_school_type_label1.Location = New System.Drawing.Point(5, 24)
-        Me.subinc_chi_edu_school_type_label1.Name = "subinc_chi_edu_school_type_label1"
-        Me.subinc_chi_edu_school_type_label1.Size = New System.Drawing.Size(60, 12)
-        Me.subinc_chi_edu_school_type_label1.TabIndex = 9
-        Me.subinc_chi_edu_school_type_label1.Text = "学校種別"
-        '
-        'subinc_chi_edu_college_label1
-        '
-        Me.subinc_chi_edu_college_label1.AutoSize = True
-        Me.subinc_chi_edu_college_label1.Location = New System.Drawing.Point(510, 3)
-        Me.subinc_chi_edu_college_label1.Name = "subinc_chi_edu_college_label1"
-        Me.subinc_chi_edu_college_label1.Size = New System.Drawing.Size(100, 12)
-        Me.subinc_chi_edu_college_label1.TabIndex = 10
-        Me.subinc_chi_edu_college_label1.Text = "大学"
-        '
-        'subinc_chi_edu_high_school_label1
-        '
-        Me.subinc_chi_edu_high_school_label1.AutoSize = True
-        Me.subinc_chi_edu_high_school_label1.Location = New System.Drawing.Point(400, 3)
-        Me.subinc_chi_edu_high_school_label1.Name = "subinc_chi_edu_high_school_label1"
-        Me.subinc_chi_edu_high_school_label1.Size = New System.Drawing.Size(100, 12)
-        Me.subinc_chi_edu_high_school_label1.TabIndex = 11
-        Me.subinc_chi_edu_high_school_label1.Text = "高校"
-        '
-        'subinc_chi_edu_mid_school_label1
-        '
-        Me.subinc_chi_edu_mid_school_label1.AutoSize = True
-        Me.subinc_chi_edu_mid_school_label1.Location = New System.Drawing.Point(290, 3)
-        Me.subinc_chi_edu_mid_school_label1.Name = "subinc_chi_edu_mid_school_label1"
-        Me.subinc_chi_edu_mid_school_label1.Size = New System.Drawing.Size(100, 12)
-        Me.subinc_chi_edu_mid_school_label1.TabIndex = 12
-        Me.subinc_chi_edu_mid_school_label1.Text = "中学校"
-        '
-        'subinc_chi_edu_ele_school_label1
-        '
-        Me.subinc_chi_edu_ele_school_label1.AutoSize = True
-        Me.subinc_chi_edu_ele_school_label1.Location = New System.Drawing.Point(180, 3)
-        Me.subinc_chi_edu_ele_school_label1.Name = "subinc_chi_edu_ele_school_label1"
-        Me.subinc_chi_edu_ele_school_label1.Size = New System.Drawing.Size(100, 12)
-        Me.subinc_chi_edu_ele_school_label1.TabIndex = 13
-        Me.subinc_chi_edu_ele_school_label1.Text = "小学校"
-        '
-        'subinc_chi_edu_kind_school_label1
-        '
-        Me.subinc_chi_edu_kind_school_label1.AutoSize = True
-        Me.subinc_chi_edu_kind_school_label1.Location = New System.Drawing.Point(70, 3)
-        Me.subinc_chi_edu_kind_school_label1.Name = "subinc_chi_edu_kind_school_label1"
-        Me.subinc_chi_edu_kind_school_label1.Size = New System.Drawing.Size(100, 12)
-        Me.subinc_chi_edu_kind_school_label1.TabIndex = 14
-        Me.subinc_chi_edu_kind_school_label1.Text = "幼稚園"
-        '
-        'subinc_chi_edu_all_val_panel1
-        '
-        Me.subinc_chi_edu_all_val_panel1.Controls.Add(Me.subinc_chi_edu_all_upval_label1)
-        Me.subinc_chi_edu_all_val_panel1.Controls.Add(Me.subinc_chi_edu_all_vals_label1)
-        Me.subinc_chi_edu_all_val_panel1.Location = New System.Drawing.Point(851, 74)
-        Me.subinc_chi_edu_all_val_panel1.Name = "subinc_chi_edu_all_val_panel1"
-        Me.subinc_chi_edu_all_val_panel1.Size = New System.Drawing.Size(91, 46)
-        Me.subinc_chi_edu_all_val_panel1.TabIndex = 11
-        '
-        'subinc_chi_edu_all_upval_label1
-        '
-        Me.subinc_chi_edu_all_upval_label1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_1BindingSource, "upall_val", True))
-        Me.subinc_chi_edu_all_upval_label1.Location = New System.Drawing.Point(3, 30)
-        Me.subinc_chi_edu_all_upval_label1.Name = "subinc_chi_edu_all_upval_label1"
-        Me.subinc_chi_edu_all_upval_label1.Size = New System.Drawing.Size(80, 12)
-        Me.subinc_chi_edu_all_upval_label1.TabIndex = 0
-        '
-        'subinc_chi_edu_all_vals_label1
-        '
-        Me.subinc_chi_edu_all_vals_label1.AutoSize = True
-        Me.subinc_chi_edu_all_vals_label1.Location = New System.Drawing.Point(3, 3)
-        Me.subinc_chi_edu_all_vals_label1.Name = "subinc_chi_edu_all_vals_label1"
-        Me.subinc_chi_edu_all_vals_label1.Size = New System.Drawing.Size(60, 12)
-        Me.subinc_chi_edu_all_vals_label1.TabIndex = 1
-        Me.subinc_chi_edu_all_vals_label1.Text = "合計金額"
+        Me.subinc_chi_edu_all_upval_label6.TabIndex = 2
+        '
+        'subinc_chi_edu7
+        '
+        Me.subinc_chi_edu7.Controls.Add(Me.subinc_chi_edu_grade_label7)
+        Me.subinc_chi_edu7.Controls.Add(Me.subinc_chi_edu_year_label7)
+        Me.subinc_chi_edu7.Controls.Add(Me.subinc_chi_edu_year_text7)
+        Me.subinc_chi_edu7.Controls.Add(Me.subinc_chi_edu_status_label7)
+        Me.subinc_chi_edu7.Controls.Add(Me.subinc_chi_edu_status_combo7)
+        Me.subinc_chi_edu7.Controls.Add(Me.subinc_chi_edu_fs_age_label7)
+        Me.subinc_chi_edu7.Controls.Add(Me.subinc_chi_edu_age_label7)
+        Me.subinc_chi_edu7.Controls.Add(Me.subinc_chi_edu_fsno_label7)
+        Me.subinc_chi_edu7.Controls.Add(Me.subinc_chi_edu_fsno_text7)
+        Me.subinc_chi_edu7.Controls.Add(Me.subinc_chi_edu_school_val_panel7)
+        Me.subinc_chi_edu7.Controls.Add(Me.subinc_chi_edu_school_type_panel7)
+        Me.subinc_chi_edu7.Controls.Add(Me.subinc_chi_edu_all_val_panel7)
+        Me.subinc_chi_edu7.Dock = System.Windows.Forms.DockStyle.Top
+        Me.subinc_chi_edu7.Location = New System.Drawing.Point(6, 806)
+        Me.subinc_chi_edu7.Name = "subinc_chi_edu7"
+        Me.subinc_chi_edu7.Size = New System.Drawing.Size(951, 124)
+        Me.subinc_chi_edu7.TabIndex = 8
+        '
+        'subinc_chi_edu_grade_label7
+        '
+        Me.subinc_chi_edu_grade_label7.AutoSize = True
+        Me.subinc_chi_edu_grade_label7.Location = New System.Drawing.Point(413, 8)
+        Me.subinc_chi_edu_grade_label7.Name = "subinc_chi_edu_grade_label7"
+        Me.subinc_chi_edu_grade_label7.Size = New System.Drawing.Size(30, 12)
+        Me.subinc_chi_edu_grade_label7.TabIndex = 0
+        Me.subinc_chi_edu_grade_label7.Text = "年生"
+        '
+        'subinc_chi_edu_year_label7
+        '
+        Me.subinc_chi_edu_year_label7.AutoSize = True
+        Me.subinc_chi_edu_year_label7.Location = New System.Drawing.Point(351, 8)
+        Me.subinc_chi_edu_year_label7.Name = "subinc_chi_edu_year_label7"
+        Me.subinc_chi_edu_year_label7.Size = New System.Drawing.Size(30, 12)
+        Me.subinc_chi_edu_year_label7.TabIndex = 1
+        Me.subinc_chi_edu_year_label7.Text = "学年"
+        '
+        'subinc_chi_edu_year_text7
+        '
+        Me.subinc_chi_edu_year_text7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_7BindingSource, "sch_status_grade", True))
+        Me.subinc_chi_edu_year_text7.Location = New System.Drawing.Point(387, 8)
+        Me.subinc_chi_edu_year_text7.Name = "subinc_chi_edu_year_text7"
+        Me.subinc_chi_edu_year_text7.Size = New System.Drawing.Size(20, 12)
+        Me.subinc_chi_edu_year_text7.TabIndex = 2
+        '
+        'subinc_chi_edu_status_label7
+        '
+        Me.subinc_chi_edu_status_label7.AutoSize = True
+        Me.subinc_chi_edu_status_label7.Location = New System.Drawing.Point(229, 8)
+        Me.subinc_chi_edu_status_label7.Name = "subinc_chi_edu_status_label7"
+        Me.subinc_chi_edu_status_label7.Size = New System.Drawing.Size(50, 12)
+        Me.subinc_chi_edu_status_label7.TabIndex = 3
+        Me.subinc_chi_edu_status_label7.Text = "就学状況"
+        '
+        'subinc_chi_edu_status_combo7
+        '
+        Me.subinc_chi_edu_status_combo7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_7BindingSource, "sch_status_mno", True))
+        Me.subinc_chi_edu_status_combo7.Location = New System.Drawing.Point(285, 8)
+        Me.subinc_chi_edu_status_combo7.Name = "subinc_chi_edu_status_combo7"
+        Me.subinc_chi_edu_status_combo7.Size = New System.Drawing.Size(60, 12)
+        Me.subinc_chi_edu_status_combo7.TabIndex = 4
+        '
+        'subinc_chi_edu_fs_age_label7
+        '
+        Me.subinc_chi_edu_fs_age_label7.AutoSize = True
+        Me.subinc_chi_edu_fs_age_label7.Location = New System.Drawing.Point(183, 8)
+        Me.subinc_chi_edu_fs_age_label7.Name = "subinc_chi_edu_fs_age_label7"
+        Me.subinc_chi_edu_fs_age_label7.Size = New System.Drawing.Size(40, 12)
+        Me.subinc_chi_edu_fs_age_label7.TabIndex = 5
+        '
+        'subinc_chi_edu_age_label7
+        '
+        Me.subinc_chi_edu_age_label7.AutoSize = True
+        Me.subinc_chi_edu_age_label7.Location = New System.Drawing.Point(147, 8)
+        Me.subinc_chi_edu_age_label7.Name = "subinc_chi_edu_age_label7"
+        Me.subinc_chi_edu_age_label7.Size = New System.Drawing.Size(30, 12)
+        Me.subinc_chi_edu_age_label7.TabIndex = 6
+        Me.subinc_chi_edu_age_label7.Text = "年齢"
+        '
+        'subinc_chi_edu_fsno_label7
+        '
+        Me.subinc_chi_edu_fsno_label7.AutoSize = True
+        Me.subinc_chi_edu_fsno_label7.Location = New System.Drawing.Point(5, 8)
+        Me.subinc_chi_edu_fsno_label7.Name = "subinc_chi_edu_fsno_label7"
+        Me.subinc_chi_edu_fsno_label7.Size = New System.Drawing.Size(40, 12)
+        Me.subinc_chi_edu_fsno_label7.TabIndex = 7
+        Me.subinc_chi_edu_fsno_label7.Text = "お子様"
+        '
+        'subinc_chi_edu_fsno_text7
+        '
+        Me.subinc_chi_edu_fsno_text7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_7BindingSource, "child_edu_fs_no", True))
+        Me.subinc_chi_edu_fsno_text7.Location = New System.Drawing.Point(51, 8)
+        Me.subinc_chi_edu_fsno_text7.Name = "subinc_chi_edu_fsno_text7"
+        Me.subinc_chi_edu_fsno_text7.Size = New System.Drawing.Size(90, 12)
+        Me.subinc_chi_edu_fsno_text7.TabIndex = 8
+        '
+        'subinc_chi_edu_school_val_panel7
+        '
+        Me.subinc_chi_edu_school_val_panel7.Controls.Add(Me.subinc_chi_edu_ele_school_val7)
+        Me.subinc_chi_edu_school_val_panel7.Controls.Add(Me.subinc_chi_edu_mid_school_val7)
+        Me.subinc_chi_edu_school_val_panel7.Controls.Add(Me.subinc_chi_edu_high_school_val7)
+        Me.subinc_chi_edu_school_val_panel7.Controls.Add(Me.subinc_chi_edu_college_school_val7)
+        Me.subinc_chi_edu_school_val_panel7.Controls.Add(Me.subinc_chi_edu_kind_school_val7)
+        Me.subinc_chi_edu_school_val_panel7.Controls.Add(Me.subinc_chi_edu_colleges_val_label7)
+        Me.subinc_chi_edu_school_val_panel7.Controls.Add(Me.subinc_chi_edu_college_val_det_btn7)
+        Me.subinc_chi_edu_school_val_panel7.Controls.Add(Me.subinc_chi_edu_college_val_label7)
+        Me.subinc_chi_edu_school_val_panel7.Controls.Add(Me.subinc_chi_edu_high_val_det_btn7)
+        Me.subinc_chi_edu_school_val_panel7.Controls.Add(Me.subinc_chi_edu_high_val_label7)
+        Me.subinc_chi_edu_school_val_panel7.Controls.Add(Me.subinc_chi_edu_mid_val_det_btn7)
+        Me.subinc_chi_edu_school_val_panel7.Controls.Add(Me.subinc_chi_edu_mid_val_label7)
+        Me.subinc_chi_edu_school_val_panel7.Controls.Add(Me.subinc_chi_edu_ele_val_det_btn7)
+        Me.subinc_chi_edu_school_val_panel7.Controls.Add(Me.subinc_chi_edu_ele_val_label7)
+        Me.subinc_chi_edu_school_val_panel7.Controls.Add(Me.subinc_chi_edu_kind_val_det_btn7)
+        Me.subinc_chi_edu_school_val_panel7.Controls.Add(Me.subinc_chi_edu_kind_val_label7)
+        Me.subinc_chi_edu_school_val_panel7.Controls.Add(Me.subinc_chi_edu_school_val_label7)
+        Me.subinc_chi_edu_school_val_panel7.Controls.Add(Me.subinc_chi_edu_school_test_val_btn7)
+        Me.subinc_chi_edu_school_val_panel7.Location = New System.Drawing.Point(3, 74)
+        Me.subinc_chi_edu_school_val_panel7.Name = "subinc_chi_edu_school_val_panel7"
+        Me.subinc_chi_edu_school_val_panel7.Size = New System.Drawing.Size(845, 46)
+        Me.subinc_chi_edu_school_val_panel7.TabIndex = 9
+        '
+        'subinc_chi_edu_ele_school_val7
+        '
+        Me.subinc_chi_edu_ele_school_val7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_7BindingSource, "ele_school_val", True))
+        Me.subinc_chi_edu_ele_school_val7.Location = New System.Drawing.Point(180, 19)
+        Me.subinc_chi_edu_ele_school_val7.Name = "subinc_chi_edu_ele_school_val7"
+        Me.subinc_chi_edu_ele_school_val7.Size = New System.Drawing.Size(58, 19)
+        Me.subinc_chi_edu_ele_school_val7.TabIndex = 0
+        '
+        'subinc_chi_edu_mid_school_val7
+        '
+        Me.subinc_chi_edu_mid_school_val7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_7BindingSource, "mid_school_val", True))
+        Me.subinc_chi_edu_mid_school_val7.Location = New System.Drawing.Point(290, 19)
+        Me.subinc_chi_edu_mid_school_val7.Name = "subinc_chi_edu_mid_school_val7"
+        Me.subinc_chi_edu_mid_school_val7.Size = New System.Drawing.Size(58, 19)
+        Me.subinc_chi_edu_mid_school_val7.TabIndex = 1
+        '
+        'subinc_chi_edu_high_school_val7
+        '
+        Me.subinc_chi_edu_high_school_val7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_7BindingSource, "high_school_val", True))
+        Me.subinc_chi_edu_high_school_val7.Location = New System.Drawing.Point(400, 19)
+        Me.subinc_chi_edu_high_school_val7.Name = "subinc_chi_edu_high_school_val7"
+        Me.subinc_chi_edu_high_school_val7.Size = New System.Drawing.Size(58, 19)
+        Me.subinc_chi_edu_high_school_val7.TabIndex = 2
+        '
+        'subinc_chi_edu_college_school_val7
+        '
+        Me.subinc_chi_edu_college_school_val7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_7BindingSource, "univ_school_val", True))
+        Me.subinc_chi_edu_college_school_val7.Location = New System.Drawing.Point(510, 19)
+        Me.subinc_chi_edu_college_school_val7.Name = "subinc_chi_edu_college_school_val7"
+        Me.subinc_chi_edu_college_school_val7.Size = New System.Drawing.Size(58, 19)
+        Me.subinc_chi_edu_college_school_val7.TabIndex = 3
+        '
+        'subinc_chi_edu_kind_school_val7
+        '
+        Me.subinc_chi_edu_kind_school_val7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_7BindingSource, "kind_school_val", True))
+        Me.subinc_chi_edu_kind_school_val7.Location = New System.Drawing.Point(70, 19)
+        Me.subinc_chi_edu_kind_school_val7.Name = "subinc_chi_edu_kind_school_val7"
+        Me.subinc_chi_edu_kind_school_val7.Size = New System.Drawing.Size(58, 19)
+        Me.subinc_chi_edu_kind_school_val7.TabIndex = 4
+        '
+        'subinc_chi_edu_colleges_val_label7
+        '
+        Me.subinc_chi_edu_colleges_val_label7.AutoSize = True
+        Me.subinc_chi_edu_colleges_val_label7.Location = New System.Drawing.Point(620, 3)
+        Me.subinc_chi_edu_colleges_val_label7.Name = "subinc_chi_edu_colleges_val_label7"
+        Me.subinc_chi_edu_colleges_val_label7.Size = New System.Drawing.Size(100, 12)
+        Me.subinc_chi_edu_colleges_val_label7.TabIndex = 5
+        Me.subinc_chi_edu_colleges_val_label7.Text = "大学等"
+        '
+        'subinc_chi_edu_college_val_det_btn7
+        '
+        Me.subinc_chi_edu_college_val_det_btn7.Location = New System.Drawing.Point(570, 18)
+        Me.subinc_chi_edu_college_val_det_btn7.Name = "subinc_chi_edu_college_val_det_btn7"
+        Me.subinc_chi_edu_college_val_det_btn7.Size = New System.Drawing.Size(40, 21)
+        Me.subinc_chi_edu_college_val_det_btn7.TabIndex = 6
+        Me.subinc_chi_edu_college_val_det_btn7.Text = "詳細"
+        Me.subinc_chi_edu_college_val_det_btn7.UseVisualStyleBackColor = True
+        '
+        'subinc_chi_edu_college_val_label7
+        '
+        Me.subinc_chi_edu_college_val_label7.AutoSize = True
+        Me.subinc_chi_edu_college_val_label7.Location = New System.Drawing.Point(510, 3)
+        Me.subinc_chi_edu_college_val_label7.Name = "subinc_chi_edu_college_val_label7"
+        Me.subinc_chi_edu_college_val_label7.Size = New System.Drawing.Size(100, 12)
+        Me.subinc_chi_edu_college_val_label7.TabIndex = 7
+        Me.subinc_chi_edu_college_val_label7.Text = "大学"
+        '
+        'subinc_chi_edu_high_val_det_btn7
+        '
+        Me.subinc_chi_edu_high_val_det_btn7.Location = New System.Drawing.Point(460, 18)
+        Me.subinc_chi_edu_high_val_det_btn7.Name = "subinc_chi_edu_high_val_det_btn7"
+        Me.subinc_chi_edu_high_val_det_btn7.Size = New System.Drawing.Size(40, 21)
+        Me.subinc_chi_edu_high_val_det_btn7.TabIndex = 8
+        Me.subinc_chi_edu_high_val_det_btn7.Text = "詳細"
+        Me.subinc_chi_edu_high_val_det_btn7.UseVisualStyleBackColor = True
+        '
+        'subinc_chi_edu_high_val_label7
+        '
+        Me.subinc_chi_edu_high_val_label7.AutoSize = True
+        Me.subinc_chi_edu_high_val_label7.Location = New System.Drawing.Point(400, 3)
+        Me.subinc_chi_edu_high_val_label7.Name = "subinc_chi_edu_high_val_label7"
+        Me.subinc_chi_edu_high_val_label7.Size = New System.Drawing.Size(100, 12)
+        Me.subinc_chi_edu_high_val_label7.TabIndex = 9
+        Me.subinc_chi_edu_high_val_label7.Text = "高校"
+        '
+        'subinc_chi_edu_mid_val_det_btn7
+        '
+        Me.subinc_chi_edu_mid_val_det_btn7.Location = New System.Drawing.Point(350, 18)
+        Me.subinc_chi_edu_mid_val_det_btn7.Name = "subinc_chi_edu_mid_val_det_btn7"
+        Me.subinc_chi_edu_mid_val_det_btn7.Size = New System.Drawing.Size(40, 21)
+        Me.subinc_chi_edu_mid_val_det_btn7.TabIndex = 10
+        Me.subinc_chi_edu_mid_val_det_btn7.Text = "詳細"
+        Me.subinc_chi_edu_mid_val_det_btn7.UseVisualStyleBackColor = True
+        '
+        'subinc_chi_edu_mid_val_label7
+        '
+        Me.subinc_chi_edu_mid_val_label7.AutoSize = True
+        Me.subinc_chi_edu_mid_val_label7.Location = New System.Drawing.Point(290, 3)
+        Me.subinc_chi_edu_mid_val_label7.Name = "subinc_chi_edu_mid_val_label7"
+        Me.subinc_chi_edu_mid_val_label7.Size = New System.Drawing.Size(100, 12)
+        Me.subinc_chi_edu_mid_val_label7.TabIndex = 11
+        Me.subinc_chi_edu_mid_val_label7.Text = "中学校"
+        '
+        'subinc_chi_edu_ele_val_det_btn7
+        '
+        Me.subinc_chi_edu_ele_val_det_btn7.Location = New System.Drawing.Point(240, 18)
+        Me.subinc_chi_edu_ele_val_det_btn7.Name = "subinc_chi_edu_ele_val_det_btn7"
+        Me.subinc_chi_edu_ele_val_det_btn7.Size = New System.Drawing.Size(40, 21)
+        Me.subinc_chi_edu_ele_val_det_btn7.TabIndex = 12
+        Me.subinc_chi_edu_ele_val_det_btn7.Text = "詳細"
+        Me.subinc_chi_edu_ele_val_det_btn7.UseVisualStyleBackColor = True
+        '
+        'subinc_chi_edu_ele_val_label7
+        '
+        Me.subinc_chi_edu_ele_val_label7.AutoSize = True
+        Me.subinc_chi_edu_ele_val_label7.Location = New System.Drawing.Point(180, 3)
+        Me.subinc_chi_edu_ele_val_label7.Name = "subinc_chi_edu_ele_val_label7"
+        Me.subinc_chi_edu_ele_val_label7.Size = New System.Drawing.Size(100, 12)
+        Me.subinc_chi_edu_ele_val_label7.TabIndex = 13
+        Me.subinc_chi_edu_ele_val_label7.Text = "小学校"
+        '
+        'subinc_chi_edu_kind_val_det_btn7
+        '
+        Me.subinc_chi_edu_kind_val_det_btn7.Location = New System.Drawing.Point(130, 18)
+        Me.subinc_chi_edu_kind_val_det_btn7.Name = "subinc_chi_edu_kind_val_det_btn7"
+        Me.subinc_chi_edu_kind_val_det_btn7.Size = New System.Drawing.Size(40, 21)
+        Me.subinc_chi_edu_kind_val_det_btn7.TabIndex = 14
+        Me.subinc_chi_edu_kind_val_det_btn7.Text = "詳細"
+        Me.subinc_chi_edu_kind_val_det_btn7.UseVisualStyleBackColor = True
+        '
+        'subinc_chi_edu_kind_val_label7
+        '
+        Me.subinc_chi_edu_kind_val_label7.AutoSize = True
+        Me.subinc_chi_edu_kind_val_label7.Location = New System.Drawing.Point(70, 3)
+        Me.subinc_chi_edu_kind_val_label7.Name = "subinc_chi_edu_kind_val_label7"
+        Me.subinc_chi_edu_kind_val_label7.Size = New System.Drawing.Size(100, 12)
+        Me.subinc_chi_edu_kind_val_label7.TabIndex = 15
+        Me.subinc_chi_edu_kind_val_label7.Text = "幼稚園"
+        '
+        'subinc_chi_edu_school_val_label7
+        '
+        Me.subinc_chi_edu_school_val_label7.AutoSize = True
+        Me.subinc_chi_edu_school_val_label7.Location = New System.Drawing.Point(5, 24)
+        Me.subinc_chi_edu_school_val_label7.Name = "subinc_chi_edu_school_val_label7"
+        Me.subinc_chi_edu_school_val_label7.Size = New System.Drawing.Size(60, 12)
+        Me.subinc_chi_edu_school_val_label7.TabIndex = 16
+        Me.subinc_chi_edu_school_val_label7.Text = "教育費"
+        '
+        'subinc_chi_edu_school_test_val_btn7
+        '
+        Me.subinc_chi_edu_school_test_val_btn7.Location = New System.Drawing.Point(620, 17)
+        Me.subinc_chi_edu_school_test_val_btn7.Name = "subinc_chi_edu_school_test_val_btn7"
+        Me.subinc_chi_edu_school_test_val_btn7.Size = New System.Drawing.Size(100, 23)
+        Me.subinc_chi_edu_school_test_val_btn7.TabIndex = 17
+        Me.subinc_chi_edu_school_test_val_btn7.Text = "教育費参考資料"
+        Me.subinc_chi_edu_school_test_val_btn7.UseVisualStyleBackColor = True
+        '
+        'subinc_chi_edu_school_type_panel7
+        '
+        Me.subinc_chi_edu_school_type_panel7.Controls.Add(Me.subinc_chi_edu_area_mno7)
+        Me.subinc_chi_edu_school_type_panel7.Controls.Add(Me.subinc_chi_edu_area_label7)
+        Me.subinc_chi_edu_school_type_panel7.Controls.Add(Me.subinc_chi_edu_study_mno7)
+        Me.subinc_chi_edu_school_type_panel7.Controls.Add(Me.subinc_chi_edu_colleges_label7)
+        Me.subinc_chi_edu_school_type_panel7.Controls.Add(Me.subinc_chi_edu_college_mno7)
+        Me.subinc_chi_edu_school_type_panel7.Controls.Add(Me.subinc_chi_edu_high_school_mno7)
+        Me.subinc_chi_edu_school_type_panel7.Controls.Add(Me.subinc_chi_edu_mid_school_mno7)
+        Me.subinc_chi_edu_school_type_panel7.Controls.Add(Me.subinc_chi_edu_ele_school_mno7)
+        Me.subinc_chi_edu_school_type_panel7.Controls.Add(Me.subinc_chi_edu_kind_school_mno7)
+        Me.subinc_chi_edu_school_type_panel7.Controls.Add(Me.subinc_chi_edu_school_type_label7)
+        Me.subinc_chi_edu_school_type_panel7.Controls.Add(Me.subinc_chi_edu_college_label7)
+        Me.subinc_chi_edu_school_type_panel7.Controls.Add(Me.subinc_chi_edu_high_school_label7)
+        Me.subinc_chi_edu_school_type_panel7.Controls.Add(Me.subinc_chi_edu_mid_school_label7)
+        Me.subinc_chi_edu_school_type_panel7.Controls.Add(Me.subinc_chi_edu_ele_school_label7)
+        Me.subinc_chi_edu_school_type_panel7.Controls.Add(Me.subinc_chi_edu_kind_school_label7)
+        Me.subinc_chi_edu_school_type_panel7.Location = New System.Drawing.Point(3, 26)
+        Me.subinc_chi_edu_school_type_panel7.Name = "subinc_chi_edu_school_type_panel7"
+        Me.subinc_chi_edu_school_type_panel7.Size = New System.Drawing.Size(941, 46)
+        Me.subinc_chi_edu_school_type_panel7.TabIndex = 10
+        '
+        'subinc_chi_edu_area_mno7
+        '
+        Me.subinc_chi_edu_area_mno7.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl4_7BindingSource, "area_mno", True))
+        Me.subinc_chi_edu_area_mno7.DataSource = Me.Areamst64BindingSource
+        Me.subinc_chi_edu_area_mno7.DisplayMember = "area_name"
+        Me.subinc_chi_edu_area_mno7.FormattingEnabled = True
+        Me.subinc_chi_edu_area_mno7.Location = New System.Drawing.Point(730, 19)
+        Me.subinc_chi_edu_area_mno7.Name = "subinc_chi_edu_area_mno7"
+        Me.subinc_chi_edu_area_mno7.Size = New System.Drawing.Size(100, 20)
+        Me.subinc_chi_edu_area_mno7.TabIndex = 0
+        Me.subinc_chi_edu_area_mno7.ValueMember = "area_name"
+        '
+        'subinc_chi_edu_area_label7
+        '
+        Me.subinc_chi_edu_area_label7.AutoSize = True
+        Me.subinc_chi_edu_area_label7.Location = New System.Drawing.Point(730, 3)
+        Me.subinc_chi_edu_area_label7.Name = "subinc_chi_edu_area_label7"
+        Me.subinc_chi_edu_area_label7.Size = New System.Drawing.Size(100, 12)
+        Me.subinc_chi_edu_area_label7.TabIndex = 1
+        Me.subinc_chi_edu_area_label7.Text = "住まい"
+        '
+        'subinc_chi_edu_study_mno7
+        '
+        Me.subinc_chi_edu_study_mno7.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl4_7BindingSource, "study_mno", True))
+        Me.subinc_chi_edu_study_mno7.DataSource = Me.Studymst64BindingSource
+        Me.subinc_chi_edu_study_mno7.DisplayMember = "study_name"
+        Me.subinc_chi_edu_study_mno7.FormattingEnabled = True
+        Me.subinc_chi_edu_study_mno7.Location = New System.Drawing.Point(620, 19)
+        Me.subinc_chi_edu_study_mno7.Name = "subinc_chi_edu_study_mno7"
+        Me.subinc_chi_edu_study_mno7.Size = New System.Drawing.Size(100, 20)
+        Me.subinc_chi_edu_study_mno7.TabIndex = 2
+        Me.subinc_chi_edu_study_mno7.ValueMember = "study_name"
+        '
+        'subinc_chi_edu_colleges_label7
+        '
+        Me.subinc_chi_edu_colleges_label7.AutoSize = True
+        Me.subinc_chi_edu_colleges_label7.Location = New System.Drawing.Point(620, 3)
+        Me.subinc_chi_edu_colleges_label7.Name = "subinc_chi_edu_colleges_label7"
+        Me.subinc_chi_edu_colleges_label7.Size = New System.Drawing.Size(100, 12)
+        Me.subinc_chi_edu_colleges_label7.TabIndex = 3
+        Me.subinc_chi_edu_colleges_label7.Text = "学部"
+        '
+        'subinc_chi_edu_college_mno7
+        '
+        Me.subinc_chi_edu_college_mno7.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl4_7BindingSource, "collenge_mno", True))
+        Me.subinc_chi_edu_college_mno7.DataSource = Me.Collengemst64BindingSource
+        Me.subinc_chi_edu_college_mno7.DisplayMember = "collenge_name"
+        Me.subinc_chi_edu_college_mno7.FormattingEnabled = True
+        Me.subinc_chi_edu_college_mno7.Location = New System.Drawing.Point(510, 19)
+        Me.subinc_chi_edu_college_mno7.Name = "subinc_chi_edu_college_mno7"
+        Me.subinc_chi_edu_college_mno7.Size = New System.Drawing.Size(100, 20)
+        Me.subinc_chi_edu_college_mno7.TabIndex = 4
+        Me.subinc_chi_edu_college_mno7.ValueMember = "collenge_name"
+        '
+        'subinc_chi_edu_high_school_mno7
+        '
+        Me.subinc_chi_edu_high_school_mno7.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl4_7BindingSource, "high_school_mno", True))
+        Me.subinc_chi_edu_high_school_mno7.DataSource = Me.Schoolmstsi6BindingSource
+        Me.subinc_chi_edu_high_school_mno7.DisplayMember = "school_name"
+        Me.subinc_chi_edu_high_school_mno7.FormattingEnabled = True
+        Me.subinc_chi_edu_high_school_mno7.Location = New System.Drawing.Point(400, 19)
+        Me.subinc_chi_edu_high_school_mno7.Name = "subinc_chi_edu_high_school_mno7"
+        Me.subinc_chi_edu_high_school_mno7.Size = New System.Drawing.Size(100, 20)
+        Me.subinc_chi_edu_high_school_mno7.TabIndex = 5
+        Me.subinc_chi_edu_high_school_mno7.ValueMember = "school_name"
+        '
+        'subinc_chi_edu_mid_school_mno7
+        '
+        Me.subinc_chi_edu_mid_school_mno7.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl4_7BindingSource, "mid_school_mno", True))
+        Me.subinc_chi_edu_mid_school_mno7.DataSource = Me.Schoolmstsi61BindingSource
+        Me.subinc_chi_edu_mid_school_mno7.DisplayMember = "school_name"
+        Me.subinc_chi_edu_mid_school_mno7.FormattingEnabled = True
+        Me.subinc_chi_edu_mid_school_mno7.Location = New System.Drawing.Point(290, 19)
+        Me.subinc_chi_edu_mid_school_mno7.Name = "subinc_chi_edu_mid_school_mno7"
+        Me.subinc_chi_edu_mid_school_mno7.Size = New System.Drawing.Size(100, 20)
+        Me.subinc_chi_edu_mid_school_mno7.TabIndex = 6
+        Me.subinc_chi_edu_mid_school_mno7.ValueMember = "school_name"
+        '
+        'subinc_chi_edu_ele_school_mno7
+        '
+        Me.subinc_chi_edu_ele_school_mno7.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl4_7BindingSource, "ele_school_mno", True))
+        Me.subinc_chi_edu_ele_school_mno7.DataSource = Me.Schoolmstsi62BindingSource
+        Me.subinc_chi_edu_ele_school_mno7.DisplayMember = "school_name"
+        Me.subinc_chi_edu_ele_school_mno7.FormattingEnabled = True
+        Me.subinc_chi_edu_ele_school_mno7.Location = New System.Drawing.Point(180, 19)
+        Me.subinc_chi_edu_ele_school_mno7.Name = "subinc_chi_edu_ele_school_mno7"
+        Me.subinc_chi_edu_ele_school_mno7.Size = New System.Drawing.Size(100, 20)
+        Me.subinc_chi_edu_ele_school_mno7.TabIndex = 7
+        Me.subinc_chi_edu_ele_school_mno7.ValueMember = "school_name"
+        '
+        'subinc_chi_edu_kind_school_mno7
+        '
+        Me.subinc_chi_edu_kind_school_mno7.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl4_7BindingSource, "kind_school_mno", True))
+        Me.subinc_chi_edu_kind_school_mno7.DataSource = Me.Schoolmstsi63BindingSource
+        Me.subinc_chi_edu_kind_school_mno7.DisplayMember = "school_name"
+        Me.subinc_chi_edu_kind_school_mno7.FormattingEnabled = True
+        Me.subinc_chi_edu_kind_school_mno7.Location = New System.Drawing.Point(70, 19)
+        Me.subinc_chi_edu_kind_school_mno7.Name = "subinc_chi_edu_kind_school_mno7"
+        Me.subinc_chi_edu_kind_school_mno7.Size = New System.Drawing.Size(100, 20)
+        Me.subinc_chi_edu_kind_school_mno7.TabIndex = 8
+        Me.subinc_chi_edu_kind_school_mno7.ValueMember = "school_name"
+        '
+        'subinc_chi_edu_school_type_label7
+        '
+        Me.subinc_chi_edu_school_type_label7.AutoSize = True
+        Me.subinc_chi_edu_school_type_label7.Location = New System.Drawing.Point(5, 24)
+        Me.subinc_chi_edu_school_type_label7.Name = "subinc_chi_edu_school_type_label7"
+        Me.subinc_chi_edu_school_type_label7.Size = New System.Drawing.Size(60, 12)
+        Me.subinc_chi_edu_school_type_label7.TabIndex = 9
+        Me.subinc_chi_edu_school_type_label7.Text = "学校種別"
+        '
+        'subinc_chi_edu_college_label7
+        '
+        Me.subinc_chi_edu_college_label7.AutoSize = True
+        Me.subinc_chi_edu_college_label7.Location = New System.Drawing.Point(510, 3)
+        Me.subinc_chi_edu_college_label7.Name = "subinc_chi_edu_college_label7"
+        Me.subinc_chi_edu_college_label7.Size = New System.Drawing.Size(100, 12)
+        Me.subinc_chi_edu_college_label7.TabIndex = 10
+        Me.subinc_chi_edu_college_label7.Text = "大学"
+        '
+        'subinc_chi_edu_high_school_label7
+        '
+        Me.subinc_chi_edu_high_school_label7.AutoSize = True
+        Me.subinc_chi_edu_high_school_label7.Location = New System.Drawing.Point(400, 3)
+        Me.subinc_chi_edu_high_school_label7.Name = "subinc_chi_edu_high_school_label7"
+        Me.subinc_chi_edu_high_school_label7.Size = New System.Drawing.Size(100, 12)
+        Me.subinc_chi_edu_high_school_label7.TabIndex = 11
+        Me.subinc_chi_edu_high_school_label7.Text = "高校"
+        '
+        'subinc_chi_edu_mid_school_label7
+        '
+        Me.subinc_chi_edu_mid_school_label7.AutoSize = True
+        Me.subinc_chi_edu_mid_school_label7.Location = New System.Drawing.Point(290, 3)
+        Me.subinc_chi_edu_mid_school_label7.Name = "subinc_chi_edu_mid_school_label7"
+        Me.subinc_chi_edu_mid_school_label7.Size = New System.Drawing.Size(100, 12)
+        Me.subinc_chi_edu_mid_school_label7.TabIndex = 12
+        Me.subinc_chi_edu_mid_school_label7.Text = "中学校"
+        '
+        'subinc_chi_edu_ele_school_label7
+        '
+        Me.subinc_chi_edu_ele_school_label7.AutoSize = True
+        Me.subinc_chi_edu_ele_school_label7.Location = New System.Drawing.Point(180, 3)
+        Me.subinc_chi_edu_ele_school_label7.Name = "subinc_chi_edu_ele_school_label7"
+        Me.subinc_chi_edu_ele_school_label7.Size = New System.Drawing.Size(100, 12)
+        Me.subinc_chi_edu_ele_school_label7.TabIndex = 13
+        Me.subinc_chi_edu_ele_school_label7.Text = "小学校"
+        '
+        'subinc_chi_edu_kind_school_label7
+        '
+        Me.subinc_chi_edu_kind_school_label7.AutoSize = True
+        Me.subinc_chi_edu_kind_school_label7.Location = New System.Drawing.Point(70, 3)
+        Me.subinc_chi_edu_kind_school_label7.Name = "subinc_chi_edu_kind_school_label7"
+        Me.subinc_chi_edu_kind_school_label7.Size = New System.Drawing.Size(100, 12)
+        Me.subinc_chi_edu_kind_school_label7.TabIndex = 14
+        Me.subinc_chi_edu_kind_school_label7.Text = "幼稚園"
+        '
+        'subinc_chi_edu_all_val_panel7
+        '
+        Me.subinc_chi_edu_all_val_panel7.Controls.Add(Me.subinc_chi_edu_all_val_label7)
+        Me.subinc_chi_edu_all_val_panel7.Controls.Add(Me.subinc_chi_edu_all_upval_label7)
+        Me.subinc_chi_edu_all_val_panel7.Controls.Add(Me.subinc_chi_edu_all_vals_label7)
+        Me.subinc_chi_edu_all_val_panel7.Location = New System.Drawing.Point(851, 74)
+        Me.subinc_chi_edu_all_val_panel7.Name = "subinc_chi_edu_all_val_panel7"
+        Me.subinc_chi_edu_all_val_panel7.Size = New System.Drawing.Size(91, 46)
+        Me.subinc_chi_edu_all_val_panel7.TabIndex = 11
+        '
+        'subinc_chi_edu_all_val_label7
+        '
+        Me.subinc_chi_edu_all_val_label7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_7BindingSource, "all_val", True))
+        Me.subinc_chi_edu_all_val_label7.Location = New System.Drawing.Point(3, 17)
+        Me.subinc_chi_edu_all_val_label7.Name = "subinc_chi_edu_all_val_label7"
+        Me.subinc_chi_edu_all_val_label7.Size = New System.Drawing.Size(80, 12)
+        Me.subinc_chi_edu_all_val_label7.TabIndex = 0
+        '
+        'subinc_chi_edu_all_upval_label7
+        '
+        Me.subinc_chi_edu_all_upval_label7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_7BindingSource, "upall_val", True))
+        Me.subinc_chi_edu_all_upval_label7.Location = New System.Drawing.Point(3, 30)
+        Me.subinc_chi_edu_all_upval_label7.Name = "subinc_chi_edu_all_upval_label7"
+        Me.subinc_chi_edu_all_upval_label7.Size = New System.Drawing.Size(80, 12)
+        Me.subinc_chi_edu_all_upval_label7.TabIndex = 1
+        '
+        'subinc_chi_edu_all_vals_label7
+        '
+        Me.subinc_chi_edu_all_vals_label7.AutoSize = True
+        Me.subinc_chi_edu_all_vals_label7.Location = New System.Drawing.Point(3, 3)
+        Me.subinc_chi_edu_all_vals_label7.Name = "subinc_chi_edu_all_vals_label7"
+        Me.subinc_chi_edu_all_vals_label7.Size = New System.Drawing.Size(60, 12)
+        Me.subinc_chi_edu_all_vals_label7.TabIndex = 2
+        Me.subinc_chi_edu_all_vals_label7.Text = "合計金額"
+        '
+        'subinc_chi_edu8
+        '
+        Me.subinc_chi_edu8.Controls.Add(Me.subinc_chi_edu_grade_label8)
+        Me.subinc_chi_edu8.Controls.Add(Me.subinc_chi_edu_year_label8)
+        Me.subinc_chi_edu8.Controls.Add(Me.subinc_chi_edu_year_text8)
+        Me.subinc_chi_edu8.Controls.Add(Me.subinc_chi_edu_status_label8)
+        Me.subinc_chi_edu8.Controls.Add(Me.subinc_chi_edu_status_combo8)
+        Me.subinc_chi_edu8.Controls.Add(Me.subinc_chi_edu_fs_age_label8)
+        Me.subinc_chi_edu8.Controls.Add(Me.subinc_chi_edu_age_label8)
+        Me.subinc_chi_edu8.Controls.Add(Me.subinc_chi_edu_fsno_label8)
+        Me.subinc_chi_edu8.Controls.Add(Me.subinc_chi_edu_fsno_text8)
+        Me.subinc_chi_edu8.Controls.Add(Me.subinc_chi_edu_school_val_panel8)
+        Me.subinc_chi_edu8.Controls.Add(Me.subinc_chi_edu_school_type_panel8)
+        Me.subinc_chi_edu8.Controls.Add(Me.subinc_chi_edu_all_val_panel8)
+        Me.subinc_chi_edu8.Dock = System.Windows.Forms.DockStyle.Top
+        Me.subinc_chi_edu8.Location = New System.Drawing.Point(6, 934)
+        Me.subinc_chi_edu8.Name = "subinc_chi_edu8"
+        Me.subinc_chi_edu8.Size = New System.Drawing.Size(951, 124)
+        Me.subinc_chi_edu8.TabIndex = 9
+        '
+        'subinc_chi_edu_grade_label8
+        '
+        Me.subinc_chi_edu_grade_label8.AutoSize = True
+        Me.subinc_chi_edu_grade_label8.Location = New System.Drawing.Point(413, 8)
+        Me.subinc_chi_edu_grade_label8.Name = "subinc_chi_edu_grade_label8"
+        Me.subinc_chi_edu_grade_label8.Size = New System.Drawing.Size(30, 12)
+        Me.subinc_chi_edu_grade_label8.TabIndex = 0
+        Me.subinc_chi_edu_grade_label8.Text = "年生"
+        '
+        'subinc_chi_edu_year_label8
+        '
+        Me.subinc_chi_edu_year_label8.AutoSize = True
+        Me.subinc_chi_edu_year_label8.Location = New System.Drawing.Point(351, 8)
+        Me.subinc_chi_edu_year_label8.Name = "subinc_chi_edu_year_label8"
+        Me.subinc_chi_edu_year_label8.Size = New System.Drawing.Size(30, 12)
+        Me.subinc_chi_edu_year_label8.TabIndex = 1
+        Me.subinc_chi_edu_year_label8.Text = "学年"
+        '
+        'subinc_chi_edu_year_text8
+        '
+        Me.subinc_chi_edu_year_text8.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_8BindingSource, "sch_status_grade", True))
+        Me.subinc_chi_edu_year_text8.Location = New System.Drawing.Point(387, 8)
+        Me.subinc_chi_edu_year_text8.Name = "subinc_chi_edu_year_text8"
+        Me.subinc_chi_edu_year_text8.Size = New System.Drawing.Size(20, 12)
+        Me.subinc_chi_edu_year_text8.TabIndex = 2
+        '
+        'subinc_chi_edu_status_label8
+        '
+        Me.subinc_chi_edu_status_label8.AutoSize = True
+        Me.subinc_chi_edu_status_label8.Location = New System.Drawing.Point(229, 8)
+        Me.subinc_chi_edu_status_label8.Name = "subinc_chi_edu_status_label8"
+        Me.subinc_chi_edu_status_label8.Size = New System.Drawing.Size(50, 12)
+        Me.subinc_chi_edu_status_label8.TabIndex = 3
+        Me.subinc_chi_edu_status_label8.Text = "就学状況"
+        '
+        'subinc_chi_edu_status_combo8
+        '
+        Me.subinc_chi_edu_status_combo8.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_8BindingSource, "sch_status_mno", True))
+        Me.subinc_chi_edu_status_combo8.Location = New System.Drawing.Point(285, 8)
+        Me.subinc_chi_edu_status_combo8.Name = "subinc_chi_edu_status_combo8"
+        Me.subinc_chi_edu_status_combo8.Size = New System.Drawing.Size(60, 12)
+        Me.subinc_chi_edu_status_combo8.TabIndex = 4
+        '
+        'subinc_chi_edu_fs_age_label8
+        '
+        Me.subinc_chi_edu_fs_age_label8.AutoSize = True
+        Me.subinc_chi_edu_fs_age_label8.Location = New System.Drawing.Point(183, 8)
+        Me.subinc_chi_edu_fs_age_label8.Name = "subinc_chi_edu_fs_age_label8"
+        Me.subinc_chi_edu_fs_age_label8.Size = New System.Drawing.Size(40, 12)
+        Me.subinc_chi_edu_fs_age_label8.TabIndex = 5
+        '
+        'subinc_chi_edu_age_label8
+        '
+        Me.subinc_chi_edu_age_label8.AutoSize = True
+        Me.subinc_chi_edu_age_label8.Location = New System.Drawing.Point(147, 8)
+        Me.subinc_chi_edu_age_label8.Name = "subinc_chi_edu_age_label8"
+        Me.subinc_chi_edu_age_label8.Size = New System.Drawing.Size(30, 12)
+        Me.subinc_chi_edu_age_label8.TabIndex = 6
+        Me.subinc_chi_edu_age_label8.Text = "年齢"
+        '
+        'subinc_chi_edu_fsno_label8
+        '
+        Me.subinc_chi_edu_fsno_label8.AutoSize = True
+        Me.subinc_chi_edu_fsno_label8.Location = New System.Drawing.Point(5, 8)
+        Me.subinc_chi_edu_fsno_label8.Name = "subinc_chi_edu_fsno_label8"
+        Me.subinc_chi_edu_fsno_label8.Size = New System.Drawing.Size(40, 12)
+        Me.subinc_chi_edu_fsno_label8.TabIndex = 7
+        Me.subinc_chi_edu_fsno_label8.Text = "お子様"
+        '
+        'subinc_chi_edu_fsno_text8
+        '
+        Me.subinc_chi_edu_fsno_text8.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_8BindingSource, "child_edu_fs_no", True))
+        Me.subinc_chi_edu_fsno_text8.Location = New System.Drawing.Point(51, 8)
+        Me.subinc_chi_edu_fsno_text8.Name = "subinc_chi_edu_fsno_text8"
+        Me.subinc_chi_edu_fsno_text8.Size = New System.Drawing.Size(90, 12)
+        Me.subinc_chi_edu_fsno_text8.TabIndex = 8
+        '
+        'subinc_chi_edu_school_val_panel8
+        '
+        Me.subinc_chi_edu_school_val_panel8.Controls.Add(Me.subinc_chi_edu_ele_school_val8)
+        Me.subinc_chi_edu_school_val_panel8.Controls.Add(Me.subinc_chi_edu_mid_school_val8)
+        Me.subinc_chi_edu_school_val_panel8.Controls.Add(Me.subinc_chi_edu_high_school_val8)
+        Me.subinc_chi_edu_school_val_panel8.Controls.Add(Me.subinc_chi_edu_college_school_val8)
+        Me.subinc_chi_edu_school_val_panel8.Controls.Add(Me.subinc_chi_edu_kind_school_val8)
+        Me.subinc_chi_edu_school_val_panel8.Controls.Add(Me.subinc_chi_edu_colleges_val_label8)
+        Me.subinc_chi_edu_school_val_panel8.Controls.Add(Me.subinc_chi_edu_college_val_det_btn8)
+        Me.subinc_chi_edu_school_val_panel8.Controls.Add(Me.subinc_chi_edu_college_val_label8)
+        Me.subinc_chi_edu_school_val_panel8.Controls.Add(Me.subinc_chi_edu_high_val_det_btn8)
+        Me.subinc_chi_edu_school_val_panel8.Controls.Add(Me.subinc_chi_edu_high_val_label8)
+        Me.subinc_chi_edu_school_val_panel8.Controls.Add(Me.subinc_chi_edu_mid_val_det_btn8)
+        Me.subinc_chi_edu_school_val_panel8.Controls.Add(Me.subinc_chi_edu_mid_val_label8)
+        Me.subinc_chi_edu_school_val_panel8.Controls.Add(Me.subinc_chi_edu_ele_val_det_btn8)
+        Me.subinc_chi_edu_school_val_panel8.Controls.Add(Me.subinc_chi_edu_ele_val_label8)
+        Me.subinc_chi_edu_school_val_panel8.Controls.Add(Me.subinc_chi_edu_kind_val_det_btn8)
+        Me.subinc_chi_edu_school_val_panel8.Controls.Add(Me.subinc_chi_edu_kind_val_label8)
+        Me.subinc_chi_edu_school_val_panel8.Controls.Add(Me.subinc_chi_edu_school_val_label8)
+        Me.subinc_chi_edu_school_val_panel8.Controls.Add(Me.subinc_chi_edu_school_test_val_btn8)
+        Me.subinc_chi_edu_school_val_panel8.Location = New System.Drawing.Point(3, 74)
+        Me.subinc_chi_edu_school_val_panel8.Name = "subinc_chi_edu_school_val_panel8"
+        Me.subinc_chi_edu_school_val_panel8.Size = New System.Drawing.Size(845, 46)
+        Me.subinc_chi_edu_school_val_panel8.TabIndex = 9
+        '
+        'subinc_chi_edu_ele_school_val8
+        '
+        Me.subinc_chi_edu_ele_school_val8.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_8BindingSource, "ele_school_val", True))
+        Me.subinc_chi_edu_ele_school_val8.Location = New System.Drawing.Point(180, 19)
+        Me.subinc_chi_edu_ele_school_val8.Name = "subinc_chi_edu_ele_school_val8"
+        Me.subinc_chi_edu_ele_school_val8.Size = New System.Drawing.Size(58, 19)
+        Me.subinc_chi_edu_ele_school_val8.TabIndex = 0
+        '
+        'subinc_chi_edu_mid_school_val8
+        '
+        Me.subinc_chi_edu_mid_school_val8.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_8BindingSource, "mid_school_val", True))
+        Me.subinc_chi_edu_mid_school_val8.Location = New System.Drawing.Point(290, 19)
+        Me.subinc_chi_edu_mid_school_val8.Name = "subinc_chi_edu_mid_school_val8"
+        Me.subinc_chi_edu_mid_school_val8.Size = New System.Drawing.Size(58, 19)
+        Me.subinc_chi_edu_mid_school_val8.TabIndex = 1
+        '
+        'subinc_chi_edu_high_school_val8
+        '
+        Me.subinc_chi_edu_high_school_val8.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_8BindingSource, "high_school_val", True))
+        Me.subinc_chi_edu_high_school_val8.Location = New System.Drawing.Point(400, 19)
+        Me.subinc_chi_edu_high_school_val8.Name = "subinc_chi_edu_high_school_val8"
+        Me.subinc_chi_edu_high_school_val8.Size = New System.Drawing.Size(58, 19)
+        Me.subinc_chi_edu_high_school_val8.TabIndex = 2
+        '
+        'subinc_chi_edu_college_school_val8
+        '
+        Me.subinc_chi_edu_college_school_val8.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_8BindingSource, "univ_school_val", True))
+        Me.subinc_chi_edu_college_school_val8.Location = New System.Drawing.Point(510, 19)
+        Me.subinc_chi_edu_college_school_val8.Name = "subinc_chi_edu_college_school_val8"
+        Me.subinc_chi_edu_college_school_val8.Size = New System.Drawing.Size(58, 19)
+        Me.subinc_chi_edu_college_school_val8.TabIndex = 3
+        '
+        'subinc_chi_edu_kind_school_val8
+        '
+        Me.subinc_chi_edu_kind_school_val8.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_8BindingSource, "kind_school_val", True))
+        Me.subinc_chi_edu_kind_school_val8.Location = New System.Drawing.Point(70, 19)
+        Me.subinc_chi_edu_kind_school_val8.Name = "subinc_chi_edu_kind_school_val8"
+        Me.subinc_chi_edu_kind_school_val8.Size = New System.Drawing.Size(58, 19)
+        Me.subinc_chi_edu_kind_school_val8.TabIndex = 4
+        '
+        'subinc_chi_edu_colleges_val_label8
+        '
+        Me.subinc_chi_edu_colleges_val_label8.AutoSize = True
+        Me.subinc_chi_edu_colleges_val_label8.Location = New System.Drawing.Point(620, 3)
+        Me.subinc_chi_edu_colleges_val_label8.Name = "subinc_chi_edu_colleges_val_label8"
+        Me.subinc_chi_edu_colleges_val_label8.Size = New System.Drawing.Size(100, 12)
+        Me.subinc_chi_edu_colleges_val_label8.TabIndex = 5
+        Me.subinc_chi_edu_colleges_val_label8.Text = "大学等"
+        '
+        'subinc_chi_edu_college_val_det_btn8
+        '
+        Me.subinc_chi_edu_college_val_det_btn8.Location = New System.Drawing.Point(570, 18)
+        Me.subinc_chi_edu_college_val_det_btn8.Name = "subinc_chi_edu_college_val_det_btn8"
+        Me.subinc_chi_edu_college_val_det_btn8.Size = New System.Drawing.Size(40, 21)
+        Me.subinc_chi_edu_college_val_det_btn8.TabIndex = 6
+        Me.subinc_chi_edu_college_val_det_btn8.Text = "詳細"
+        Me.subinc_chi_edu_college_val_det_btn8.UseVisualStyleBackColor = True
+        '
+        'subinc_chi_edu_college_val_label8
+        '
+        Me.subinc_chi_edu_college_val_label8.AutoSize = True
+        Me.subinc_chi_edu_college_val_label8.Location = New System.Drawing.Point(510, 3)
+        Me.subinc_chi_edu_college_val_label8.Name = "subinc_chi_edu_college_val_label8"
+        Me.subinc_chi_edu_college_val_label8.Size = New System.Drawing.Size(100, 12)
+        Me.subinc_chi_edu_college_val_label8.TabIndex = 7
+        Me.subinc_chi_edu_college_val_label8.Text = "大学"
+        '
+        'subinc_chi_edu_high_val_det_btn8
+        '
+        Me.subinc_chi_edu_high_val_det_btn8.Location = New System.Drawing.Point(460, 18)
+        Me.subinc_chi_edu_high_val_det_btn8.Name = "subinc_chi_edu_high_val_det_btn8"
+        Me.subinc_chi_edu_high_val_det_btn8.Size = New System.Drawing.Size(40, 21)
+        Me.subinc_chi_edu_high_val_det_btn8.TabIndex = 8
+        Me.subinc_chi_edu_high_val_det_btn8.Text = "詳細"
+        Me.subinc_chi_edu_high_val_det_btn8.UseVisualStyleBackColor = True
+        '
+        'subinc_chi_edu_high_val_label8
+        '
+        Me.subinc_chi_edu_high_val_label8.AutoSize = True
+        Me.subinc_chi_edu_high_val_label8.Location = New System.Drawing.Point(400, 3)
+        Me.subinc_chi_edu_high_val_label8.Name = "subinc_chi_edu_high_val_label8"
+        Me.subinc_chi_edu_high_val_label8.Size = New System.Drawing.Size(100, 12)
+        Me.subinc_chi_edu_high_val_label8.TabIndex = 9
+        Me.subinc_chi_edu_high_val_label8.Text = "高校"
+        '
+        'subinc_chi_edu_mid_val_det_btn8
+        '
+        Me.subinc_chi_edu_mid_val_det_btn8.Location = New System.Drawing.Point(350, 18)
+        Me.subinc_chi_edu_mid_val_det_btn8.Name = "subinc_chi_edu_mid_val_det_btn8"
+        Me.subinc_chi_edu_mid_val_det_btn8.Size = New System.Drawing.Size(40, 21)
+        Me.subinc_chi_edu_mid_val_det_btn8.TabIndex = 10
+        Me.subinc_chi_edu_mid_val_det_btn8.Text = "詳細"
+        Me.subinc_chi_edu_mid_val_det_btn8.UseVisualStyleBackColor = True
+        '
+        'subinc_chi_edu_mid_val_label8
+        '
+        Me.subinc_chi_edu_mid_val_label8.AutoSize = True
+        Me.subinc_chi_edu_mid_val_label8.Location = New System.Drawing.Point(290, 3)
+        Me.subinc_chi_edu_mid_val_label8.Name = "subinc_chi_edu_mid_val_label8"
+        Me.subinc_chi_edu_mid_val_label8.Size = New System.Drawing.Size(100, 12)
+        Me.subinc_chi_edu_mid_val_label8.TabIndex = 11
+        Me.subinc_chi_edu_mid_val_label8.Text = "中学校"
+        '
+        'subinc_chi_edu_ele_val_det_btn8
+        '
+        Me.subinc_chi_edu_ele_val_det_btn8.Location = New System.Drawing.Point(240, 18)
+        Me.subinc_chi_edu_ele_val_det_btn8.Name = "subinc_chi_edu_ele_val_det_btn8"
+        Me.subinc_chi_edu_ele_val_det_btn8.Size = New System.Drawing.Size(40, 21)
+        Me.subinc_chi_edu_ele_val_det_btn8.TabIndex = 12
+        Me.subinc_chi_edu_ele_val_det_btn8.Text = "詳細"
+        Me.subinc_chi_edu_ele_val_det_btn8.UseVisualStyleBackColor = True
+        '
+        'subinc_chi_edu_ele_val_label8
+        '
+        Me.subinc_chi_edu_ele_val_label8.AutoSize = True
+        Me.subinc_chi_edu_ele_val_label8.Location = New System.Drawing.Point(180, 3)
+        Me.subinc_chi_edu_ele_val_label8.Name = "subinc_chi_edu_ele_val_label8"
+        Me.subinc_chi_edu_ele_val_label8.Size = New System.Drawing.Size(100, 12)
+        Me.subinc_chi_edu_ele_val_label8.TabIndex = 13
+        Me.subinc_chi_edu_ele_val_label8.Text = "小学校"
+        '
+        'subinc_chi_edu_kind_val_det_btn8
+        '
+        Me.subinc_chi_edu_kind_val_det_btn8.Location = New System.Drawing.Point(130, 18)
+        Me.subinc_chi_edu_kind_val_det_btn8.Name = "subinc_chi_edu_kind_val_det_btn8"
+        Me.subinc_chi_edu_kind_val_det_btn8.Size = New System.Drawing.Size(40, 21)
+        Me.subinc_chi_edu_kind_val_det_btn8.TabIndex = 14
+        Me.subinc_chi_edu_kind_val_det_btn8.Text = "詳細"
+        Me.subinc_chi_edu_kind_val_det_btn8.UseVisualStyleBackColor = True
+        '
+        'subinc_chi_edu_kind_val_label8
+        '
+        Me.subinc_chi_edu_kind_val_label8.AutoSize = True
+        Me.subinc_chi_edu_kind_val_label8.Location = New System.Drawing.Point(70, 3)
+        Me.subinc_chi_edu_kind_val_label8.Name = "subinc_chi_edu_kind_val_label8"
+        Me.subinc_chi_edu_kind_val_label8.Size = New System.Drawing.Size(100, 12)
+        Me.subinc_chi_edu_kind_val_label8.TabIndex = 15
+        Me.subinc_chi_edu_kind_val_label8.Text = "幼稚園"
+        '
+        'subinc_chi_edu_school_val_label8
+        '
+        Me.subinc_chi_edu_school_val_label8.AutoSize = True
+        Me.subinc_chi_edu_school_val_label8.Location = New System.Drawing.Point(5, 24)
+        Me.subinc_chi_edu_school_val_label8.Name = "subinc_chi_edu_school_val_label8"
+        Me.subinc_chi_edu_school_val_label8.Size = New System.Drawing.Size(60, 12)
+        Me.subinc_chi_edu_school_val_label8.TabIndex = 16
+        Me.subinc_chi_edu_school_val_label8.Text = "教育費"
+        '
+        'subinc_chi_edu_school_test_val_btn8
+        '
+        Me.subinc_chi_edu_school_test_val_btn8.Location = New System.Drawing.Point(620, 17)
+        Me.subinc_chi_edu_school_test_val_btn8.Name = "subinc_chi_edu_school_test_val_btn8"
+        Me.subinc_chi_edu_school_test_val_btn8.Size = New System.Drawing.Size(100, 23)
+        Me.subinc_chi_edu_school_test_val_btn8.TabIndex = 17
+        Me.subinc_chi_edu_school_test_val_btn8.Text = "教育費参考資料"
+        Me.subinc_chi_edu_school_test_val_btn8.UseVisualStyleBackColor = True
+        '
+        'subinc_chi_edu_school_type_panel8
+        '
+        Me.subinc_chi_edu_school_type_panel8.Controls.Add(Me.subinc_chi_edu_area_mno8)
+        Me.subinc_chi_edu_school_type_panel8.Controls.Add(Me.subinc_chi_edu_area_label8)
+        Me.subinc_chi_edu_school_type_panel8.Controls.Add(Me.subinc_chi_edu_study_mno8)
+        Me.subinc_chi_edu_school_type_panel8.Controls.Add(Me.subinc_chi_edu_colleges_label8)
+        Me.subinc_chi_edu_school_type_panel8.Controls.Add(Me.subinc_chi_edu_college_mno8)
+        Me.subinc_chi_edu_school_type_panel8.Controls.Add(Me.subinc_chi_edu_high_school_mno8)
+        Me.subinc_chi_edu_school_type_panel8.Controls.Add(Me.subinc_chi_edu_mid_school_mno8)
+        Me.subinc_chi_edu_school_type_panel8.Controls.Add(Me.subinc_chi_edu_ele_school_mno8)
+        Me.subinc_chi_edu_school_type_panel8.Controls.Add(Me.subinc_chi_edu_kind_school_mno8)
+        Me.subinc_chi_edu_school_type_panel8.Controls.Add(Me.subinc_chi_edu_school_type_label8)
+        Me.subinc_chi_edu_school_type_panel8.Controls.Add(Me.subinc_chi_edu_college_label8)
+        Me.subinc_chi_edu_school_type_panel8.Controls.Add(Me.subinc_chi_edu_high_school_label8)
+        Me.subinc_chi_edu_school_type_panel8.Controls.Add(Me.subinc_chi_edu_mid_school_label8)
+        Me.subinc_chi_edu_school_type_panel8.Controls.Add(Me.subinc_chi_edu_ele_school_label8)
+        Me.subinc_chi_edu_school_type_panel8.Controls.Add(Me.subinc_chi_edu_kind_school_label8)
+        Me.subinc_chi_edu_school_type_panel8.Location = New System.Drawing.Point(3, 26)
+        Me.subinc_chi_edu_school_type_panel8.Name = "subinc_chi_edu_school_type_panel8"
+        Me.subinc_chi_edu_school_type_panel8.Size = New System.Drawing.Size(941, 46)
+        Me.subinc_chi_edu_school_type_panel8.TabIndex = 10
+        '
+        'subinc_chi_edu_area_mno8
+        '
+        Me.subinc_chi_edu_area_mno8.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl4_8BindingSource, "area_mno", True))
+        Me.subinc_chi_edu_area_mno8.DataSource = Me.Areamst74BindingSource
+        Me.subinc_chi_edu_area_mno8.DisplayMember = "area_name"
+        Me.subinc_chi_edu_area_mno8.FormattingEnabled = True
+        Me.subinc_chi_edu_area_mno8.Location = New System.Drawing.Point(730, 19)
+        Me.subinc_chi_edu_area_mno8.Name = "subinc_chi_edu_area_mno8"
+        Me.subinc_chi_edu_area_mno8.Size = New System.Drawing.Size(100, 20)
+        Me.subinc_chi_edu_area_mno8.TabIndex = 0
+        Me.subinc_chi_edu_area_mno8.ValueMember = "area_name"
+        '
+        'subinc_chi_edu_area_label8
+        '
+        Me.subinc_chi_edu_area_label8.AutoSize = True
+        Me.subinc_chi_edu_area_label8.Location = New System.Drawing.Point(730, 3)
+        Me.subinc_chi_edu_area_label8.Name = "subinc_chi_edu_area_label8"
+        Me.subinc_chi_edu_area_label8.Size = New System.Drawing.Size(100, 12)
+        Me.subinc_chi_edu_area_label8.TabIndex = 1
+        Me.subinc_chi_edu_area_label8.Text = "住まい"
+        '
+        'subinc_chi_edu_study_mno8
+        '
+        Me.subinc_chi_edu_study_mno8.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl4_8BindingSource, "study_mno", True))
+        Me.subinc_chi_edu_study_mno8.DataSource = Me.Studymst74BindingSource
+        Me.subinc_chi_edu_study_mno8.DisplayMember = "study_name"
+        Me.subinc_chi_edu_study_mno8.FormattingEnabled = True
+        Me.subinc_chi_edu_study_mno8.Location = New System.Drawing.Point(620, 19)
+        Me.subinc_chi_edu_study_mno8.Name = "subinc_chi_edu_study_mno8"
+        Me.subinc_chi_edu_study_mno8.Size = New System.Drawing.Size(100, 20)
+        Me.subinc_chi_edu_study_mno8.TabIndex = 2
+        Me.subinc_chi_edu_study_mno8.ValueMember = "study_name"
+        '
+        'subinc_chi_edu_colleges_label8
+        '
+        Me.subinc_chi_edu_colleges_label8.AutoSize = True
+        Me.subinc_chi_edu_colleges_label8.Location = New System.Drawing.Point(620, 3)
+        Me.subinc_chi_edu_colleges_label8.Name = "subinc_chi_edu_colleges_label8"
+        Me.subinc_chi_edu_colleges_label8.Size = New System.Drawing.Size(100, 12)
+        Me.subinc_chi_edu_colleges_label8.TabIndex = 3
+        Me.subinc_chi_edu_colleges_label8.Text = "学部"
+        '
+        'subinc_chi_edu_college_mno8
+        '
+        Me.subinc_chi_edu_college_mno8.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl4_8BindingSource, "collenge_mno", True))
+        Me.subinc_chi_edu_college_mno8.DataSource = Me.Collengemst74BindingSource
+        Me.subinc_chi_edu_college_mno8.DisplayMember = "collenge_name"
+        Me.subinc_chi_edu_college_mno8.FormattingEnabled = True
+        Me.subinc_chi_edu_college_mno8.Location = New System.Drawing.Point(510, 19)
+        Me.subinc_chi_edu_college_mno8.Name = "subinc_chi_edu_college_mno8"
+        Me.subinc_chi_edu_college_mno8.Size = New System.Drawing.Size(100, 20)
+        Me.subinc_chi_edu_college_mno8.TabIndex = 4
+        Me.subinc_chi_edu_college_mno8.ValueMember = "collenge_name"
+        '
+        'subinc_chi_edu_high_school_mno8
+        '
+        Me.subinc_chi_edu_high_school_mno8.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl4_8BindingSource, "high_school_mno", True))
+        Me.subinc_chi_edu_high_school_mno8.DataSource = Me.Schoolmstsi7BindingSource
+        Me.subinc_chi_edu_high_school_mno8.DisplayMember = "school_name"
+        Me.subinc_chi_edu_high_school_mno8.FormattingEnabled = True
+        Me.subinc_chi_edu_high_school_mno8.Location = New System.Drawing.Point(400, 19)
+        Me.subinc_chi_edu_high_school_mno8.Name = "subinc_chi_edu_high_school_mno8"
+        Me.subinc_chi_edu_high_school_mno8.Size = New System.Drawing.Size(100, 20)
+        Me.subinc_chi_edu_high_school_mno8.TabIndex = 5
+        Me.subinc_chi_edu_high_school_mno8.ValueMember = "school_name"
+        '
+        'subinc_chi_edu_mid_school_mno8
+        '
+        Me.subinc_chi_edu_mid_school_mno8.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl4_8BindingSource, "mid_school_mno", True))
+        Me.subinc_chi_edu_mid_school_mno8.DataSource = Me.Schoolmstsi71BindingSource
+        Me.subinc_chi_edu_mid_school_mno8.DisplayMember = "school_name"
+        Me.subinc_chi_edu_mid_school_mno8.FormattingEnabled = True
+        Me.subinc_chi_edu_mid_school_mno8.Location = New System.Drawing.Point(290, 19)
+        Me.subinc_chi_edu_mid_school_mno8.Name = "subinc_chi_edu_mid_school_mno8"
+        Me.subinc_chi_edu_mid_school_mno8.Size = New System.Drawing.Size(100, 20)
+        Me.subinc_chi_edu_mid_school_mno8.TabIndex = 6
+        Me.subinc_chi_edu_mid_school_mno8.ValueMember = "school_name"
+        '
+        'subinc_chi_edu_ele_school_mno8
+        '
+        Me.subinc_chi_edu_ele_school_mno8.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl4_8BindingSource, "ele_school_mno", True))
+        Me.subinc_chi_edu_ele_school_mno8.DataSource = Me.Schoolmstsi72BindingSource
+        Me.subinc_chi_edu_ele_school_mno8.DisplayMember = "school_name"
+        Me.subinc_chi_edu_ele_school_mno8.FormattingEnabled = True
+        Me.subinc_chi_edu_ele_school_mno8.Location = New System.Drawing.Point(180, 19)
+        Me.subinc_chi_edu_ele_school_mno8.Name = "subinc_chi_edu_ele_school_mno8"
+        Me.subinc_chi_edu_ele_school_mno8.Size = New System.Drawing.Size(100, 20)
+        Me.subinc_chi_edu_ele_school_mno8.TabIndex = 7
+        Me.subinc_chi_edu_ele_school_mno8.ValueMember = "school_name"
+        '
+        'subinc_chi_edu_kind_school_mno8
+        '
+        Me.subinc_chi_edu_kind_school_mno8.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl4_8BindingSource, "kind_school_mno", True))
+        Me.subinc_chi_edu_kind_school_mno8.DataSource = Me.Schoolmstsi73BindingSource
+        Me.subinc_chi_edu_kind_school_mno8.DisplayMember = "school_name"
+        Me.subinc_chi_edu_kind_school_mno8.FormattingEnabled = True
+        Me.subinc_chi_edu_kind_school_mno8.Location = New System.Drawing.Point(70, 19)
+        Me.subinc_chi_edu_kind_school_mno8.Name = "subinc_chi_edu_kind_school_mno8"
+        Me.subinc_chi_edu_kind_school_mno8.Size = New System.Drawing.Size(100, 20)
+        Me.subinc_chi_edu_kind_school_mno8.TabIndex = 8
+        Me.subinc_chi_edu_kind_school_mno8.ValueMember = "school_name"
+        '
+        'subinc_chi_edu_school_type_label8
+        '
+        Me.subinc_chi_edu_school_type_label8.AutoSize = True
+        Me.subinc_chi_edu_school_type_label8.Location = New System.Drawing.Point(5, 24)
+        Me.subinc_chi_edu_school_type_label8.Name = "subinc_chi_edu_school_type_label8"
+        Me.subinc_chi_edu_school_type_label8.Size = New System.Drawing.Size(60, 12)
+        Me.subinc_chi_edu_school_type_label8.TabIndex = 9
+        Me.subinc_chi_edu_school_type_label8.Text = "学校種別"
+        '
+        'subinc_chi_edu_college_label8
+        '
+        Me.subinc_chi_edu_college_label8.AutoSize = True
+        Me.subinc_chi_edu_college_label8.Location = New System.Drawing.Point(510, 3)
+        Me.subinc_chi_edu_college_label8.Name = "subinc_chi_edu_college_label8"
+        Me.subinc_chi_edu_college_label8.Size = New System.Drawing.Size(100, 12)
+        Me.subinc_chi_edu_college_label8.TabIndex = 10
+        Me.subinc_chi_edu_college_label8.Text = "大学"
+        '
+        'subinc_chi_edu_high_school_label8
+        '
+        Me.subinc_chi_edu_high_school_label8.AutoSize = True
+        Me.subinc_chi_edu_high_school_label8.Location = New System.Drawing.Point(400, 3)
+        Me.subinc_chi_edu_high_school_label8.Name = "subinc_chi_edu_high_school_label8"
+        Me.subinc_chi_edu_high_school_label8.Size = New System.Drawing.Size(100, 12)
+        Me.subinc_chi_edu_high_school_label8.TabIndex = 11
+        Me.subinc_chi_edu_high_school_label8.Text = "高校"
+        '
+        'subinc_chi_edu_mid_school_label8
+        '
+        Me.subinc_chi_edu_mid_school_label8.AutoSize = True
+        Me.subinc_chi_edu_mid_school_label8.Location = New System.Drawing.Point(290, 3)
+        Me.subinc_chi_edu_mid_school_label8.Name = "subinc_chi_edu_mid_school_label8"
+        Me.subinc_chi_edu_mid_school_label8.Size = New System.Drawing.Size(100, 12)
+        Me.subinc_chi_edu_mid_school_label8.TabIndex = 12
+        Me.subinc_chi_edu_mid_school_label8.Text = "中学校"
+        '
+        'subinc_chi_edu_ele_school_label8
+        '
+        Me.subinc_chi_edu_ele_school_label8.AutoSize = True
+        Me.subinc_chi_edu_ele_school_label8.Location = New System.Drawing.Point(180, 3)
+        Me.subinc_chi_edu_ele_school_label8.Name = "subinc_chi_edu_ele_school_label8"
+        Me.subinc_chi_edu_ele_school_label8.Size = New System.Drawing.Size(100, 12)
+        Me.subinc_chi_edu_ele_school_label8.TabIndex = 13
+        Me.subinc_chi_edu_ele_school_label8.Text = "小学校"
+        '
+        'subinc_chi_edu_kind_school_label8
+        '
+        Me.subinc_chi_edu_kind_school_label8.AutoSize = True
+        Me.subinc_chi_edu_kind_school_label8.Location = New System.Drawing.Point(70, 3)
+        Me.subinc_chi_edu_kind_school_label8.Name = "subinc_chi_edu_kind_school_label8"
+        Me.subinc_chi_edu_kind_school_label8.Size = New System.Drawing.Size(100, 12)
+        Me.subinc_chi_edu_kind_school_label8.TabIndex = 14
+        Me.subinc_chi_edu_kind_school_label8.Text = "幼稚園"
+        '
+        'subinc_chi_edu_all_val_panel8
+        '
+        Me.subinc_chi_edu_all_val_panel8.Controls.Add(Me.subinc_chi_edu_all_val_label8)
+        Me.subinc_chi_edu_all_val_panel8.Controls.Add(Me.subinc_chi_edu_all_upval_label8)
+        Me.subinc_chi_edu_all_val_panel8.Controls.Add(Me.subinc_chi_edu_all_vals_label8)
+        Me.subinc_chi_edu_all_val_panel8.Location = New System.Drawing.Point(851, 74)
+        Me.subinc_chi_edu_all_val_panel8.Name = "subinc_chi_edu_all_val_panel8"
+        Me.subinc_chi_edu_all_val_panel8.Size = New System.Drawing.Size(91, 46)
+        Me.subinc_chi_edu_all_val_panel8.TabIndex = 11
+        '
+        'subinc_chi_edu_all_val_label8
+        '
+        Me.subinc_chi_edu_all_val_label8.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_8BindingSource, "all_val", True))
+        Me.subinc_chi_edu_all_val_label8.Location = New System.Drawing.Point(3, 17)
+        Me.subinc_chi_edu_all_val_label8.Name = "subinc_chi_edu_all_val_label8"
+        Me.subinc_chi_edu_all_val_label8.Size = New System.Drawing.Size(80, 12)
+        Me.subinc_chi_edu_all_val_label8.TabIndex = 0
+        '
+        'subinc_chi_edu_all_upval_label8
+        '
+        Me.subinc_chi_edu_all_upval_label8.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_8BindingSource, "upall_val", True))
+        Me.subinc_chi_edu_all_upval_label8.Location = New System.Drawing.Point(3, 30)
+        Me.subinc_chi_edu_all_upval_label8.Name = "subinc_chi_edu_all_upval_label8"
+        Me.subinc_chi_edu_all_upval_label8.Size = New System.Drawing.Size(80, 12)
+        Me.subinc_chi_edu_all_upval_label8.TabIndex = 1
+        '
+        'subinc_chi_edu_all_vals_label8
+        '
+        Me.subinc_chi_edu_all_vals_label8.AutoSize = True
+        Me.subinc_chi_edu_all_vals_label8.Location = New System.Drawing.Point(3, 3)
+        Me.subinc_chi_edu_all_vals_label8.Name = "subinc_chi_edu_all_vals_label8"
+        Me.subinc_chi_edu_all_vals_label8.Size = New System.Drawing.Size(60, 12)
+        Me.subinc_chi_edu_all_vals_label8.TabIndex = 2
+        Me.subinc_chi_edu_all_vals_label8.Text = "合計金額"
         '
         'subinc_child_edu_all_panel
         '
         Me.subinc_child_edu_all_panel.Controls.Add(Me.subinc_child_edu_all_label)
         Me.subinc_child_edu_all_panel.Controls.Add(Me.subinc_child_edu_all_text)
+        Me.subinc_child_edu_all_panel.Dock = System.Windows.Forms.DockStyle.Top
         Me.subinc_child_edu_all_panel.Location = New System.Drawing.Point(6, 1062)
         Me.subinc_child_edu_all_panel.Name = "subinc_child_edu_all_panel"
         Me.subinc_child_edu_all_panel.Size = New System.Drawing.Size(202, 29)
@@ -9110,200 +9300,11 @@ Partial Class Form1
         'subinc_child_mar_panel
         '
         Me.subinc_child_mar_panel.Controls.Add(Me.subinc_child_mar_group)
+        Me.subinc_child_mar_panel.Dock = System.Windows.Forms.DockStyle.Top
         Me.subinc_child_mar_panel.Location = New System.Drawing.Point(3, 1118)
         Me.subinc_child_mar_panel.Name = "subinc_child_mar_panel"
         Me.subinc_child_mar_panel.Size = New System.Drawing.Size(969, 221)
         Me.subinc_child_mar_panel.TabIndex = 1
-        '
-        'subinc_child_mar_group
-        '
-        Me.subinc_child_mar_group.Controls.Add(Me.subinc_child_mar_chk)
-        Me.subinc_child_mar_group.Controls.Add(Me.subinc_child_mar_datalist)
-        Me.subinc_child_mar_group.Controls.Add(Me.subinc_child_mar_all_panel)
-        Me.subinc_child_mar_group.Location = New System.Drawing.Point(3, 3)
-        Me.subinc_child_mar_group.Name = "subinc_child_mar_group"
-        Me.subinc_child_mar_group.Size = New System.Drawing.Size(963, 211)
-        Me.subinc_child_mar_group.TabIndex = 0
-        Me.subinc_child_mar_group.TabStop = False
-        Me.subinc_child_mar_group.Text = " お子様への援助 "
-        '
-        'subinc_child_mar_chk
-        '
-        Me.subinc_child_mar_chk.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Emergencypattbl3BindingSource, "child_mar_chk", True))
-        Me.subinc_child_mar_chk.AutoSize = True
-        Me.subinc_child_mar_chk.Location = New System.Drawing.Point(6, 20)
-        Me.subinc_child_mar_chk.Name = "subinc_child_mar_chk"
-        Me.subinc_child_mar_chk.Size = New System.Drawing.Size(65, 16)
-        Me.subinc_child_mar_chk.TabIndex = 0
-        Me.subinc_child_mar_chk.Text = "該当なし"
-        Me.subinc_child_mar_chk.UseVisualStyleBackColor = True
-        '
-        'subinc_child_mar_datalist
-        '
-        Me.subinc_child_mar_datalist.AllowUserToResizeRows = False
-        Me.subinc_child_mar_datalist.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.subinc_child_mar_datalist.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.subincchildmar_fsno_colum, Me.subincchildmar_hopeaidage_colum, Me.DataGridViewTextBoxColumn45, Me.subincchildmar_hopeaidval_colum, Me.IdDataGridViewTextBoxColumn43, Me.subincchildmar_family_no_colum, Me.subincchildmar_fami_pat_no_colum, Me.ChildmarnoDataGridViewTextBoxColumn4, Me.subincchildmar_emergency_pat_no_colum})
-        Me.subinc_child_mar_datalist.DataSource = Me.Emechimartbl3BindingSource
-        Me.subinc_child_mar_datalist.Location = New System.Drawing.Point(6, 38)
-        Me.subinc_child_mar_datalist.Name = "subinc_child_mar_datalist"
-        Me.subinc_child_mar_datalist.RowTemplate.Height = 21
-        Me.subinc_child_mar_datalist.Size = New System.Drawing.Size(951, 130)
-        Me.subinc_child_mar_datalist.TabIndex = 1
-        '
-        'subincchildmar_fsno_colum
-        '
-        Me.subincchildmar_fsno_colum.DataSource = Me.FamstrutblchiBindingSource
-        Me.subincchildmar_fsno_colum.DataPropertyName = "child_mar_fs_no"
-        Me.subincchildmar_fsno_colum.DisplayMember = "fam_name"
-        Me.subincchildmar_fsno_colum.HeaderText = "お子様"
-        Me.subincchildmar_fsno_colum.Name = "subincchildmar_fsno_colum"
-        Me.subincchildmar_fsno_colum.ValueMember = "fam_name"
-        Me.subincchildmar_fsno_colum.Width = 60
-        '
-        'subincchildmar_hopeaidage_colum
-        '
-        Me.subincchildmar_hopeaidage_colum.DataPropertyName = "hope_aid_age"
-        Me.subincchildmar_hopeaidage_colum.HeaderText = "援助年齢"
-        Me.subincchildmar_hopeaidage_colum.Name = "subincchildmar_hopeaidage_colum"
-        Me.subincchildmar_hopeaidage_colum.Width = 66
-        '
-        'DataGridViewTextBoxColumn45
-        '
-        Me.DataGridViewTextBoxColumn45.DataPropertyName = "hope_aid_year"
-        Me.DataGridViewTextBoxColumn45.HeaderText = "援助年"
-        Me.DataGridViewTextBoxColumn45.Name = "DataGridViewTextBoxColumn45"
-        Me.DataGridViewTextBoxColumn45.Width = 60
-        '
-        'subincchildmar_hopeaidval_colum
-        '
-        Me.subincchildmar_hopeaidval_colum.DataPropertyName = "hope_aid_val"
-        Me.subincchildmar_hopeaidval_colum.HeaderText = "援助額"
-        Me.subincchildmar_hopeaidval_colum.Name = "subincchildmar_hopeaidval_colum"
-        Me.subincchildmar_hopeaidval_colum.Width = 60
-        '
-        'IdDataGridViewTextBoxColumn43
-        '
-        Me.IdDataGridViewTextBoxColumn43.DataPropertyName = "id"
-        Me.IdDataGridViewTextBoxColumn43.HeaderText = "id"
-        Me.IdDataGridViewTextBoxColumn43.Name = "IdDataGridViewTextBoxColumn43"
-        Me.IdDataGridViewTextBoxColumn43.Visible = False
-        '
-        'subincchildmar_family_no_colum
-        '
-        Me.subincchildmar_family_no_colum.DataPropertyName = "family_no"
-        Me.subincchildmar_family_no_colum.HeaderText = "family_no"
-        Me.subincchildmar_family_no_colum.Name = "subincchildmar_family_no_colum"
-        Me.subincchildmar_family_no_colum.Visible = False
-        '
-        'subincchildmar_fami_pat_no_colum
-        '
-        Me.subincchildmar_fami_pat_no_colum.DataPropertyName = "fami_pat_no"
-        Me.subincchildmar_fami_pat_no_colum.HeaderText = "fami_pat_no"
-        Me.subincchildmar_fami_pat_no_colum.Name = "subincchildmar_fami_pat_no_colum"
-        Me.subincchildmar_fami_pat_no_colum.Visible = False
-        '
-        'ChildmarnoDataGridViewTextBoxColumn4
-        '
-        Me.ChildmarnoDataGridViewTextBoxColumn4.DataPropertyName = "child_mar_no"
-        Me.ChildmarnoDataGridViewTextBoxColumn4.HeaderText = "child_mar_no"
-        Me.ChildmarnoDataGridViewTextBoxColumn4.Name = "ChildmarnoDataGridViewTextBoxColumn4"
-        Me.ChildmarnoDataGridViewTextBoxColumn4.Visible = False
-        '
-        'subincchildmar_emergency_pat_no_colum
-        '
-        Me.subincchildmar_emergency_pat_no_colum.DataPropertyName = "emergency_pat_no"
-        Me.subincchildmar_emergency_pat_no_colum.HeaderText = "emergency_pat_no"
-        Me.subincchildmar_emergency_pat_no_colum.Name = "subincchildmar_emergency_pat_no_colum"
-        Me.subincchildmar_emergency_pat_no_colum.Visible = False
-        '
-        'subinc_child_mar_all_panel
-        '
-        Me.subinc_child_mar_all_panel.Controls.Add(Me.subinc_child_mar_all_label)
-        Me.subinc_child_mar_all_panel.Controls.Add(Me.subinc_child_mar_all)
-        Me.subinc_child_mar_all_panel.Location = New System.Drawing.Point(6, 172)
-        Me.subinc_child_mar_all_panel.Name = "subinc_child_mar_all_panel"
-        Me.subinc_child_mar_all_panel.Size = New System.Drawing.Size(214, 29)
-        Me.subinc_child_mar_all_panel.TabIndex = 2
-        '
-        'subinc_child_mar_all_label
-        '
-        Me.subinc_child_mar_all_label.AutoSize = True
-        Me.subinc_child_mar_all_label.Location = New System.Drawing.Point(3, 7)
-        Me.subinc_child_mar_all_label.Name = "subinc_child_mar_all_label"
-        Me.subinc_child_mar_all_label.Size = New System.Drawing.Size(110, 12)
-        Me.subinc_child_mar_all_label.TabIndex = 0
-        Me.subinc_child_mar_all_label.Text = "お子様への援助合計"
-        '
-        'subinc_child_mar_all
-        '
-        Me.subinc_child_mar_all.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Emergencypattbl3BindingSource, "help_all", True))
-        Me.subinc_child_mar_all.Location = New System.Drawing.Point(115, 3)
-        Me.subinc_child_mar_all.Name = "subinc_child_mar_all"
-        Me.subinc_child_mar_all.ReadOnly = True
-        Me.subinc_child_mar_all.Size = New System.Drawing.Size(90, 19)
-        Me.subinc_child_mar_all.TabIndex = 1
-        '
-        'emergency_tab
-        '
-        Me.emergency_tab.Controls.Add(Me.surpen_fai_group)
-        Me.emergency_tab.Controls.Add(Me.surpen_fai_end_panel)
-        Me.emergency_tab.Controls.Add(Me.bus_bene_group)
-        Me.emergency_tab.Controls.Add(Me.eme_loan_group)
-        Me.emergency_tab.Controls.Add(Me.eme_loan_end_panel)
-        Me.emergency_tab.Controls.Add(Me.eme_life_ins_group)
-        Me.emergency_tab.Controls.Add(Me.eme_damage_ins_group)
-        Me.emergency_tab.Controls.Add(Me.eme_damege_ins_end_panel)
-        Me.emergency_tab.Controls.Add(Me.eme_ins_all_panel)
-        Me.emergency_tab.Controls.Add(Me.eme_re_interd_panel)
-        Me.emergency_tab.Controls.Add(Me.eme_tmp_income_panel)
-        Me.emergency_tab.Controls.Add(Me.eme_tmp_income_end_panel)
-        Me.emergency_tab.Controls.Add(Me.eme_ano_income_panel)
-        Me.emergency_tab.Controls.Add(Me.eme_ano_income_end_panel)
-        Me.emergency_tab.Controls.Add(Me.eme_soc_ins_panel)
-        Me.emergency_tab.Controls.Add(Me.eme_tax_panel)
-        Me.emergency_tab.Controls.Add(Me.eme_tax_end_panel)
-        Me.emergency_tab.Controls.Add(Me.eme_income_all_panel)
-        Me.emergency_tab.AutoScroll = True
-        Me.emergency_tab.Location = New System.Drawing.Point(4, 22)
-        Me.emergency_tab.Name = "emergency_tab"
-        Me.emergency_tab.Size = New System.Drawing.Size(1000, 474)
-        Me.emergency_tab.TabIndex = 14
-        Me.emergency_tab.Text = "もしもの時"
-        Me.emergency_tab.UseVisualStyleBackColor = True
-        '
-        'surpen_fai_group
-        '
-        Me.surpen_fai_group.Controls.Add(Me.surpen_fai_chk)
-        Me.surpen_fai_group.Controls.Add(Me.retirement1_btn)
-        Me.surpen_fai_group.Controls.Add(Me.retirement2_btn)
-        Me.surpen_fai_group.Controls.Add(Me.surpen_fai_datalist2)
-        Me.surpen_fai_group.Controls.Add(Me.surpen_fai_datalist1)
-        Me.surpen_fai_group.Location = New System.Drawing.Point(3, 3)
-        Me.surpen_fai_group.Name = "surpen_fai_group"
-        Me.surpen_fai_group.Size = New System.Drawing.Size(975, 319)
-        Me.surpen_fai_group.TabIndex = 0
-        Me.surpen_fai_group.TabStop = False
-        Me.surpen_fai_group.Text = " 障害＆遺族厚生年金計算用 "
-        '
-        'surpen_fai_chk
-        '
-        Me.surpen_fai_chk.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Fampattblf1BindingSource, "surpen_fai_chk", True))
-        Me.surpen_fai_chk.AutoSize = True
-        Me.surpen_fai_chk.Location = New System.Drawing.Point(6, 20)
-        Me.surpen_fai_chk.Name = "surpen_fai_chk"
-        Me.surpen_fai_chk.Size = New System.Drawing.Size(65, 16)
-        Me.surpen_fai_chk.TabIndex = 0
-        Me.surpen_fai_chk.Text = "該当なし"
-        Me.surpen_fai_chk.UseVisualStyleBackColor = True
-        '
-        'retirement1_btn
-        '
-        Me.retirement1_btn.Location = New System.Drawing.Point(77, 18)
-        Me.retirement1_btn.Name = "retirement1_btn"
-        Me.retirement1_btn.Size = New System.Drawing.Size(110, 23)
-        Me.retirement1_btn.TabIndex = 1
-        Me.retirement1_btn.Text = "年金計算（本人）"
-        Me.retirement1_btn.UseVisualStyleBackColor = True
     End Sub
 
 End Class

@@ -7,6 +7,196 @@ Partial Class Form1
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponentPart5()
         '
+        'subinc_child_mar_group
+        '
+        Me.subinc_child_mar_group.Controls.Add(Me.subinc_child_mar_chk)
+        Me.subinc_child_mar_group.Controls.Add(Me.subinc_child_mar_datalist)
+        Me.subinc_child_mar_group.Controls.Add(Me.subinc_child_mar_all_panel)
+        Me.subinc_child_mar_group.Location = New System.Drawing.Point(3, 3)
+        Me.subinc_child_mar_group.Name = "subinc_child_mar_group"
+        Me.subinc_child_mar_group.Size = New System.Drawing.Size(963, 211)
+        Me.subinc_child_mar_group.TabIndex = 0
+        Me.subinc_child_mar_group.TabStop = False
+        Me.subinc_child_mar_group.Text = " お子様への援助 "
+        '
+        'subinc_child_mar_chk
+        '
+        Me.subinc_child_mar_chk.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Emergencypattbl3BindingSource, "child_mar_chk", True))
+        Me.subinc_child_mar_chk.AutoSize = True
+        Me.subinc_child_mar_chk.Location = New System.Drawing.Point(6, 20)
+        Me.subinc_child_mar_chk.Name = "subinc_child_mar_chk"
+        Me.subinc_child_mar_chk.Size = New System.Drawing.Size(65, 16)
+        Me.subinc_child_mar_chk.TabIndex = 0
+        Me.subinc_child_mar_chk.Text = "該当なし"
+        Me.subinc_child_mar_chk.UseVisualStyleBackColor = True
+        '
+        'subinc_child_mar_datalist
+        '
+        Me.subinc_child_mar_datalist.AllowUserToResizeRows = False
+        Me.subinc_child_mar_datalist.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.subinc_child_mar_datalist.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.subincchildmar_fsno_colum, Me.subincchildmar_hopeaidage_colum, Me.DataGridViewTextBoxColumn45, Me.subincchildmar_hopeaidval_colum, Me.IdDataGridViewTextBoxColumn43, Me.subincchildmar_family_no_colum, Me.subincchildmar_fami_pat_no_colum, Me.ChildmarnoDataGridViewTextBoxColumn4, Me.subincchildmar_emergency_pat_no_colum})
+        Me.subinc_child_mar_datalist.DataSource = Me.Emechimartbl3BindingSource
+        Me.subinc_child_mar_datalist.Location = New System.Drawing.Point(6, 38)
+        Me.subinc_child_mar_datalist.Name = "subinc_child_mar_datalist"
+        Me.subinc_child_mar_datalist.RowTemplate.Height = 21
+        Me.subinc_child_mar_datalist.Size = New System.Drawing.Size(951, 130)
+        Me.subinc_child_mar_datalist.TabIndex = 1
+        '
+        'subincchildmar_fsno_colum
+        '
+        Me.subincchildmar_fsno_colum.DataSource = Me.FamstrutblchiBindingSource
+        Me.subincchildmar_fsno_colum.DataPropertyName = "child_mar_fs_no"
+        Me.subincchildmar_fsno_colum.DisplayMember = "fam_name"
+        Me.subincchildmar_fsno_colum.HeaderText = "お子様"
+        Me.subincchildmar_fsno_colum.Name = "subincchildmar_fsno_colum"
+        Me.subincchildmar_fsno_colum.ValueMember = "fam_name"
+        Me.subincchildmar_fsno_colum.Width = 90
+        '
+        'subincchildmar_hopeaidage_colum
+        '
+        Me.subincchildmar_hopeaidage_colum.DataPropertyName = "hope_aid_age"
+        Me.subincchildmar_hopeaidage_colum.HeaderText = "援助年齢"
+        Me.subincchildmar_hopeaidage_colum.Name = "subincchildmar_hopeaidage_colum"
+        Me.subincchildmar_hopeaidage_colum.Width = 66
+        '
+        'DataGridViewTextBoxColumn45
+        '
+        Me.DataGridViewTextBoxColumn45.DataPropertyName = "hope_aid_year"
+        Me.DataGridViewTextBoxColumn45.HeaderText = "援助年"
+        Me.DataGridViewTextBoxColumn45.Name = "DataGridViewTextBoxColumn45"
+        Me.DataGridViewTextBoxColumn45.Width = 60
+        '
+        'subincchildmar_hopeaidval_colum
+        '
+        Me.subincchildmar_hopeaidval_colum.DataPropertyName = "hope_aid_val"
+        Me.subincchildmar_hopeaidval_colum.HeaderText = "援助額"
+        Me.subincchildmar_hopeaidval_colum.Name = "subincchildmar_hopeaidval_colum"
+        Me.subincchildmar_hopeaidval_colum.Width = 60
+        '
+        'IdDataGridViewTextBoxColumn43
+        '
+        Me.IdDataGridViewTextBoxColumn43.DataPropertyName = "id"
+        Me.IdDataGridViewTextBoxColumn43.HeaderText = "id"
+        Me.IdDataGridViewTextBoxColumn43.Name = "IdDataGridViewTextBoxColumn43"
+        Me.IdDataGridViewTextBoxColumn43.Visible = False
+        '
+        'subincchildmar_family_no_colum
+        '
+        Me.subincchildmar_family_no_colum.DataPropertyName = "family_no"
+        Me.subincchildmar_family_no_colum.HeaderText = "family_no"
+        Me.subincchildmar_family_no_colum.Name = "subincchildmar_family_no_colum"
+        Me.subincchildmar_family_no_colum.Visible = False
+        '
+        'subincchildmar_fami_pat_no_colum
+        '
+        Me.subincchildmar_fami_pat_no_colum.DataPropertyName = "fami_pat_no"
+        Me.subincchildmar_fami_pat_no_colum.HeaderText = "fami_pat_no"
+        Me.subincchildmar_fami_pat_no_colum.Name = "subincchildmar_fami_pat_no_colum"
+        Me.subincchildmar_fami_pat_no_colum.Visible = False
+        '
+        'ChildmarnoDataGridViewTextBoxColumn4
+        '
+        Me.ChildmarnoDataGridViewTextBoxColumn4.DataPropertyName = "child_mar_no"
+        Me.ChildmarnoDataGridViewTextBoxColumn4.HeaderText = "child_mar_no"
+        Me.ChildmarnoDataGridViewTextBoxColumn4.Name = "ChildmarnoDataGridViewTextBoxColumn4"
+        Me.ChildmarnoDataGridViewTextBoxColumn4.Visible = False
+        '
+        'subincchildmar_emergency_pat_no_colum
+        '
+        Me.subincchildmar_emergency_pat_no_colum.DataPropertyName = "emergency_pat_no"
+        Me.subincchildmar_emergency_pat_no_colum.HeaderText = "emergency_pat_no"
+        Me.subincchildmar_emergency_pat_no_colum.Name = "subincchildmar_emergency_pat_no_colum"
+        Me.subincchildmar_emergency_pat_no_colum.Visible = False
+        '
+        'subinc_child_mar_all_panel
+        '
+        Me.subinc_child_mar_all_panel.Controls.Add(Me.subinc_child_mar_all_label)
+        Me.subinc_child_mar_all_panel.Controls.Add(Me.subinc_child_mar_all)
+        Me.subinc_child_mar_all_panel.Location = New System.Drawing.Point(6, 172)
+        Me.subinc_child_mar_all_panel.Name = "subinc_child_mar_all_panel"
+        Me.subinc_child_mar_all_panel.Size = New System.Drawing.Size(214, 29)
+        Me.subinc_child_mar_all_panel.TabIndex = 2
+        '
+        'subinc_child_mar_all_label
+        '
+        Me.subinc_child_mar_all_label.AutoSize = True
+        Me.subinc_child_mar_all_label.Location = New System.Drawing.Point(3, 7)
+        Me.subinc_child_mar_all_label.Name = "subinc_child_mar_all_label"
+        Me.subinc_child_mar_all_label.Size = New System.Drawing.Size(110, 12)
+        Me.subinc_child_mar_all_label.TabIndex = 0
+        Me.subinc_child_mar_all_label.Text = "お子様への援助合計"
+        '
+        'subinc_child_mar_all
+        '
+        Me.subinc_child_mar_all.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Emergencypattbl3BindingSource, "help_all", True))
+        Me.subinc_child_mar_all.Location = New System.Drawing.Point(115, 3)
+        Me.subinc_child_mar_all.Name = "subinc_child_mar_all"
+        Me.subinc_child_mar_all.ReadOnly = True
+        Me.subinc_child_mar_all.Size = New System.Drawing.Size(90, 19)
+        Me.subinc_child_mar_all.TabIndex = 1
+        '
+        'emergency_tab
+        '
+        Me.emergency_tab.Controls.Add(Me.surpen_fai_group)
+        Me.emergency_tab.Controls.Add(Me.surpen_fai_end_panel)
+        Me.emergency_tab.Controls.Add(Me.bus_bene_group)
+        Me.emergency_tab.Controls.Add(Me.eme_loan_group)
+        Me.emergency_tab.Controls.Add(Me.eme_loan_end_panel)
+        Me.emergency_tab.Controls.Add(Me.eme_life_ins_group)
+        Me.emergency_tab.Controls.Add(Me.eme_damage_ins_group)
+        Me.emergency_tab.Controls.Add(Me.eme_damege_ins_end_panel)
+        Me.emergency_tab.Controls.Add(Me.eme_ins_all_panel)
+        Me.emergency_tab.Controls.Add(Me.eme_re_interd_panel)
+        Me.emergency_tab.Controls.Add(Me.eme_tmp_income_panel)
+        Me.emergency_tab.Controls.Add(Me.eme_tmp_income_end_panel)
+        Me.emergency_tab.Controls.Add(Me.eme_ano_income_panel)
+        Me.emergency_tab.Controls.Add(Me.eme_ano_income_end_panel)
+        Me.emergency_tab.Controls.Add(Me.eme_soc_ins_panel)
+        Me.emergency_tab.Controls.Add(Me.eme_tax_panel)
+        Me.emergency_tab.Controls.Add(Me.eme_tax_end_panel)
+        Me.emergency_tab.Controls.Add(Me.eme_income_all_panel)
+        Me.emergency_tab.AutoScroll = True
+        Me.emergency_tab.Location = New System.Drawing.Point(4, 22)
+        Me.emergency_tab.Name = "emergency_tab"
+        Me.emergency_tab.Size = New System.Drawing.Size(1000, 474)
+        Me.emergency_tab.TabIndex = 14
+        Me.emergency_tab.Text = "もしもの時"
+        Me.emergency_tab.UseVisualStyleBackColor = True
+        '
+        'surpen_fai_group
+        '
+        Me.surpen_fai_group.Controls.Add(Me.surpen_fai_chk)
+        Me.surpen_fai_group.Controls.Add(Me.retirement1_btn)
+        Me.surpen_fai_group.Controls.Add(Me.retirement2_btn)
+        Me.surpen_fai_group.Controls.Add(Me.surpen_fai_datalist2)
+        Me.surpen_fai_group.Controls.Add(Me.surpen_fai_datalist1)
+        Me.surpen_fai_group.Location = New System.Drawing.Point(3, 3)
+        Me.surpen_fai_group.Name = "surpen_fai_group"
+        Me.surpen_fai_group.Size = New System.Drawing.Size(975, 319)
+        Me.surpen_fai_group.TabIndex = 0
+        Me.surpen_fai_group.TabStop = False
+        Me.surpen_fai_group.Text = " 障害＆遺族厚生年金計算用 "
+        '
+        'surpen_fai_chk
+        '
+        Me.surpen_fai_chk.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Fampattblf1BindingSource, "surpen_fai_chk", True))
+        Me.surpen_fai_chk.AutoSize = True
+        Me.surpen_fai_chk.Location = New System.Drawing.Point(6, 20)
+        Me.surpen_fai_chk.Name = "surpen_fai_chk"
+        Me.surpen_fai_chk.Size = New System.Drawing.Size(65, 16)
+        Me.surpen_fai_chk.TabIndex = 0
+        Me.surpen_fai_chk.Text = "該当なし"
+        Me.surpen_fai_chk.UseVisualStyleBackColor = True
+        '
+        'retirement1_btn
+        '
+        Me.retirement1_btn.Location = New System.Drawing.Point(77, 18)
+        Me.retirement1_btn.Name = "retirement1_btn"
+        Me.retirement1_btn.Size = New System.Drawing.Size(110, 23)
+        Me.retirement1_btn.TabIndex = 1
+        Me.retirement1_btn.Text = "年金計算（本人）"
+        Me.retirement1_btn.UseVisualStyleBackColor = True
+        '
         'retirement2_btn
         '
         Me.retirement2_btn.Location = New System.Drawing.Point(193, 18)
@@ -33,7 +223,7 @@ Partial Class Form1
         Me.surpenfai_fsno_colum2.DataPropertyName = "surpen_fai_fs_no"
         Me.surpenfai_fsno_colum2.HeaderText = "対象者"
         Me.surpenfai_fsno_colum2.Name = "surpenfai_fsno_colum2"
-        Me.surpenfai_fsno_colum2.Width = 60
+        Me.surpenfai_fsno_colum2.Width = 90
         '
         'surpenfai_monaveearn_colum2
         '
@@ -125,7 +315,7 @@ Partial Class Form1
         Me.surpenfai_fsno_colum1.DataPropertyName = "surpen_fai_fs_no"
         Me.surpenfai_fsno_colum1.HeaderText = "対象者"
         Me.surpenfai_fsno_colum1.Name = "surpenfai_fsno_colum1"
-        Me.surpenfai_fsno_colum1.Width = 60
+        Me.surpenfai_fsno_colum1.Width = 90
         '
         'surpenfai_monaveearn_colum1
         '
@@ -236,13 +426,13 @@ Partial Class Form1
         '
         Me.TableLayoutPanel3.ColumnCount = 8
         Me.TableLayoutPanel3.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 57.0!))
-        Me.TableLayoutPanel3.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 110.0!))
-        Me.TableLayoutPanel3.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 110.0!))
-        Me.TableLayoutPanel3.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 110.0!))
-        Me.TableLayoutPanel3.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 110.0!))
-        Me.TableLayoutPanel3.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 110.0!))
-        Me.TableLayoutPanel3.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 110.0!))
-        Me.TableLayoutPanel3.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 110.0!))
+        Me.TableLayoutPanel3.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 14.29!))
+        Me.TableLayoutPanel3.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 14.29!))
+        Me.TableLayoutPanel3.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 14.29!))
+        Me.TableLayoutPanel3.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 14.29!))
+        Me.TableLayoutPanel3.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 14.29!))
+        Me.TableLayoutPanel3.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 14.29!))
+        Me.TableLayoutPanel3.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 14.29!))
         Me.TableLayoutPanel3.Controls.Add(Me.Bus_bene_fs_no_label, 1, 0)
         Me.TableLayoutPanel3.Controls.Add(Me.Death_retire_20_label, 2, 0)
         Me.TableLayoutPanel3.Controls.Add(Me.Death_retire_30_label, 3, 0)
@@ -254,7 +444,7 @@ Partial Class Form1
         Me.TableLayoutPanel3.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 16.0!))
         Me.TableLayoutPanel3.Location = New System.Drawing.Point(6, 38)
         Me.TableLayoutPanel3.Name = "TableLayoutPanel3"
-        Me.TableLayoutPanel3.Size = New System.Drawing.Size(963, 16)
+        Me.TableLayoutPanel3.Size = New System.Drawing.Size(827, 16)
         Me.TableLayoutPanel3.TabIndex = 1
         '
         'Bus_bene_fs_no_label
@@ -491,6 +681,7 @@ Partial Class Form1
         'eme_loan_group
         '
         Me.eme_loan_group.Controls.Add(Me.eme_loan_chk)
+        Me.eme_loan_group.Controls.Add(Me.eme_loan_label)
         Me.eme_loan_group.Controls.Add(Me.eme_loan_text)
         Me.eme_loan_group.Controls.Add(Me.eme_loan_datalist)
         Me.eme_loan_group.Location = New System.Drawing.Point(3, 456)
@@ -511,14 +702,23 @@ Partial Class Form1
         Me.eme_loan_chk.Text = "該当なし"
         Me.eme_loan_chk.UseVisualStyleBackColor = True
         '
+        'eme_loan_label
+        '
+        Me.eme_loan_label.AutoSize = True
+        Me.eme_loan_label.Location = New System.Drawing.Point(77, 22)
+        Me.eme_loan_label.Name = "eme_loan_label"
+        Me.eme_loan_label.Size = New System.Drawing.Size(62, 12)
+        Me.eme_loan_label.TabIndex = 1
+        Me.eme_loan_label.Text = "ローン合計"
+        '
         'eme_loan_text
         '
         Me.eme_loan_text.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Fampattblf1BindingSource, "eme_loan_all", True))
-        Me.eme_loan_text.Location = New System.Drawing.Point(77, 18)
+        Me.eme_loan_text.Location = New System.Drawing.Point(141, 18)
         Me.eme_loan_text.Name = "eme_loan_text"
         Me.eme_loan_text.ReadOnly = True
         Me.eme_loan_text.Size = New System.Drawing.Size(90, 19)
-        Me.eme_loan_text.TabIndex = 1
+        Me.eme_loan_text.TabIndex = 2
         '
         'eme_loan_datalist
         '
@@ -530,7 +730,7 @@ Partial Class Form1
         Me.eme_loan_datalist.Name = "eme_loan_datalist"
         Me.eme_loan_datalist.RowTemplate.Height = 21
         Me.eme_loan_datalist.Size = New System.Drawing.Size(963, 130)
-        Me.eme_loan_datalist.TabIndex = 2
+        Me.eme_loan_datalist.TabIndex = 3
         '
         'emeloan_mno_colum
         '
@@ -733,7 +933,7 @@ Partial Class Form1
         Me.emelifeins_contfsno_colum.HeaderText = "契約者"
         Me.emelifeins_contfsno_colum.Name = "emelifeins_contfsno_colum"
         Me.emelifeins_contfsno_colum.ValueMember = "fam_name"
-        Me.emelifeins_contfsno_colum.Width = 60
+        Me.emelifeins_contfsno_colum.Width = 90
         '
         'emelifeins_insurefsno_colum
         '
@@ -743,7 +943,7 @@ Partial Class Form1
         Me.emelifeins_insurefsno_colum.HeaderText = "被保険者"
         Me.emelifeins_insurefsno_colum.Name = "emelifeins_insurefsno_colum"
         Me.emelifeins_insurefsno_colum.ValueMember = "fam_name"
-        Me.emelifeins_insurefsno_colum.Width = 66
+        Me.emelifeins_insurefsno_colum.Width = 90
         '
         'emelifeins_recipifsno_colum
         '
@@ -753,7 +953,7 @@ Partial Class Form1
         Me.emelifeins_recipifsno_colum.HeaderText = "受取人"
         Me.emelifeins_recipifsno_colum.Name = "emelifeins_recipifsno_colum"
         Me.emelifeins_recipifsno_colum.ValueMember = "fam_name"
-        Me.emelifeins_recipifsno_colum.Width = 60
+        Me.emelifeins_recipifsno_colum.Width = 90
         '
         'emelifeins_litaxmno_colum
         '
@@ -975,7 +1175,7 @@ Partial Class Form1
         Me.emedamageins_contfsno_colum.HeaderText = "契約者"
         Me.emedamageins_contfsno_colum.Name = "emedamageins_contfsno_colum"
         Me.emedamageins_contfsno_colum.ValueMember = "fam_name"
-        Me.emedamageins_contfsno_colum.Width = 60
+        Me.emedamageins_contfsno_colum.Width = 90
         '
         'emedamageins_insurefsno_colum
         '
@@ -985,7 +1185,7 @@ Partial Class Form1
         Me.emedamageins_insurefsno_colum.HeaderText = "被保険者"
         Me.emedamageins_insurefsno_colum.Name = "emedamageins_insurefsno_colum"
         Me.emedamageins_insurefsno_colum.ValueMember = "fam_name"
-        Me.emedamageins_insurefsno_colum.Width = 66
+        Me.emedamageins_insurefsno_colum.Width = 90
         '
         'emedamageins_recipifsno_colum
         '
@@ -995,7 +1195,7 @@ Partial Class Form1
         Me.emedamageins_recipifsno_colum.HeaderText = "受取人"
         Me.emedamageins_recipifsno_colum.Name = "emedamageins_recipifsno_colum"
         Me.emedamageins_recipifsno_colum.ValueMember = "fam_name"
-        Me.emedamageins_recipifsno_colum.Width = 60
+        Me.emedamageins_recipifsno_colum.Width = 90
         '
         'emedamageins_contyear_colum
         '
@@ -1269,7 +1469,7 @@ Partial Class Form1
         Me.eme_reinterd_fsno_colum.HeaderText = "対象者"
         Me.eme_reinterd_fsno_colum.Name = "eme_reinterd_fsno_colum"
         Me.eme_reinterd_fsno_colum.ValueMember = "fam_name"
-        Me.eme_reinterd_fsno_colum.Width = 60
+        Me.eme_reinterd_fsno_colum.Width = 90
         '
         'eme_reinterd_startage_colum
         '
@@ -1495,7 +1695,7 @@ Partial Class Form1
         Me.eme_tmpincome_fsno_colum.HeaderText = "対象者"
         Me.eme_tmpincome_fsno_colum.Name = "eme_tmpincome_fsno_colum"
         Me.eme_tmpincome_fsno_colum.ValueMember = "fam_name"
-        Me.eme_tmpincome_fsno_colum.Width = 60
+        Me.eme_tmpincome_fsno_colum.Width = 90
         '
         'eme_tmpincome_startage_colum
         '
@@ -1725,7 +1925,7 @@ Partial Class Form1
         Me.eme_anoincome_fsno_colum.HeaderText = "対象者"
         Me.eme_anoincome_fsno_colum.Name = "eme_anoincome_fsno_colum"
         Me.eme_anoincome_fsno_colum.ValueMember = "fam_name"
-        Me.eme_anoincome_fsno_colum.Width = 60
+        Me.eme_anoincome_fsno_colum.Width = 90
         '
         'eme_anoincome_startage_colum
         '
@@ -1948,7 +2148,7 @@ Partial Class Form1
         Me.emesocins_fsno_colum.HeaderText = "対象者"
         Me.emesocins_fsno_colum.Name = "emesocins_fsno_colum"
         Me.emesocins_fsno_colum.ValueMember = "fam_name"
-        Me.emesocins_fsno_colum.Width = 60
+        Me.emesocins_fsno_colum.Width = 90
         '
         'emesocins_socinsval_colum
         '
@@ -2051,9 +2251,9 @@ Partial Class Form1
         Me.eme_soc_ins_all_panel.Controls.Add(Me.eme_soc_ins_allyear_label)
         Me.eme_soc_ins_all_panel.Controls.Add(Me.eme_soc_ins_allyear)
         Me.eme_soc_ins_all_panel.Controls.Add(Me.eme_soc_ins_allyear_yen_label)
-        Me.eme_soc_ins_all_panel.Controls.Add(Me.eme_soc_incs_yearall_yen_label)
         Me.eme_soc_ins_all_panel.Controls.Add(Me.eme_soc_ins_yearall_label)
         Me.eme_soc_ins_all_panel.Controls.Add(Me.eme_soc_ins_yearall)
+        Me.eme_soc_ins_all_panel.Controls.Add(Me.eme_soc_incs_yearall_yen_label)
         Me.eme_soc_ins_all_panel.Location = New System.Drawing.Point(6, 172)
         Me.eme_soc_ins_all_panel.Name = "eme_soc_ins_all_panel"
         Me.eme_soc_ins_all_panel.Size = New System.Drawing.Size(366, 29)
@@ -2086,32 +2286,32 @@ Partial Class Form1
         Me.eme_soc_ins_allyear_yen_label.TabIndex = 2
         Me.eme_soc_ins_allyear_yen_label.Text = "万円"
         '
-        'eme_soc_incs_yearall_yen_label
-        '
-        Me.eme_soc_incs_yearall_yen_label.AutoSize = True
-        Me.eme_soc_incs_yearall_yen_label.Location = New System.Drawing.Point(183, 7)
-        Me.eme_soc_incs_yearall_yen_label.Name = "eme_soc_incs_yearall_yen_label"
-        Me.eme_soc_incs_yearall_yen_label.Size = New System.Drawing.Size(26, 12)
-        Me.eme_soc_incs_yearall_yen_label.TabIndex = 3
-        Me.eme_soc_incs_yearall_yen_label.Text = "万円"
-        '
         'eme_soc_ins_yearall_label
         '
         Me.eme_soc_ins_yearall_label.AutoSize = True
-        Me.eme_soc_ins_yearall_label.Location = New System.Drawing.Point(215, 7)
+        Me.eme_soc_ins_yearall_label.Location = New System.Drawing.Point(183, 7)
         Me.eme_soc_ins_yearall_label.Name = "eme_soc_ins_yearall_label"
         Me.eme_soc_ins_yearall_label.Size = New System.Drawing.Size(50, 12)
-        Me.eme_soc_ins_yearall_label.TabIndex = 4
+        Me.eme_soc_ins_yearall_label.TabIndex = 3
         Me.eme_soc_ins_yearall_label.Text = "合計金額"
         '
         'eme_soc_ins_yearall
         '
         Me.eme_soc_ins_yearall.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Fampattblf1BindingSource, "eme_soc_ins_yearall", True))
-        Me.eme_soc_ins_yearall.Location = New System.Drawing.Point(267, 3)
+        Me.eme_soc_ins_yearall.Location = New System.Drawing.Point(235, 3)
         Me.eme_soc_ins_yearall.Name = "eme_soc_ins_yearall"
         Me.eme_soc_ins_yearall.ReadOnly = True
         Me.eme_soc_ins_yearall.Size = New System.Drawing.Size(90, 19)
-        Me.eme_soc_ins_yearall.TabIndex = 5
+        Me.eme_soc_ins_yearall.TabIndex = 4
+        '
+        'eme_soc_incs_yearall_yen_label
+        '
+        Me.eme_soc_incs_yearall_yen_label.AutoSize = True
+        Me.eme_soc_incs_yearall_yen_label.Location = New System.Drawing.Point(331, 7)
+        Me.eme_soc_incs_yearall_yen_label.Name = "eme_soc_incs_yearall_yen_label"
+        Me.eme_soc_incs_yearall_yen_label.Size = New System.Drawing.Size(26, 12)
+        Me.eme_soc_incs_yearall_yen_label.TabIndex = 5
+        Me.eme_soc_incs_yearall_yen_label.Text = "万円"
         '
         'eme_tax_panel
         '
@@ -2164,7 +2364,7 @@ Partial Class Form1
         Me.emetax_fsno_colum.HeaderText = "対象者"
         Me.emetax_fsno_colum.Name = "emetax_fsno_colum"
         Me.emetax_fsno_colum.ValueMember = "fam_name"
-        Me.emetax_fsno_colum.Width = 60
+        Me.emetax_fsno_colum.Width = 90
         '
         'emetax_taxval_colum
         '
@@ -2572,40 +2772,40 @@ Partial Class Form1
         '
         'financal_asset_all_panel
         '
-        Me.financal_asset_all_panel.Controls.Add(Me.man_label1)
         Me.financal_asset_all_panel.Controls.Add(Me.financal_asset_all_label)
         Me.financal_asset_all_panel.Controls.Add(Me.financal_asset_all)
+        Me.financal_asset_all_panel.Controls.Add(Me.man_label1)
         Me.financal_asset_all_panel.Location = New System.Drawing.Point(6, 172)
         Me.financal_asset_all_panel.Name = "financal_asset_all_panel"
         Me.financal_asset_all_panel.Size = New System.Drawing.Size(210, 29)
         Me.financal_asset_all_panel.TabIndex = 2
         '
-        'man_label1
-        '
-        Me.man_label1.AutoSize = True
-        Me.man_label1.Location = New System.Drawing.Point(3, 7)
-        Me.man_label1.Name = "man_label1"
-        Me.man_label1.Size = New System.Drawing.Size(26, 12)
-        Me.man_label1.TabIndex = 0
-        Me.man_label1.Text = "万円"
-        '
         'financal_asset_all_label
         '
         Me.financal_asset_all_label.AutoSize = True
-        Me.financal_asset_all_label.Location = New System.Drawing.Point(35, 7)
+        Me.financal_asset_all_label.Location = New System.Drawing.Point(3, 7)
         Me.financal_asset_all_label.Name = "financal_asset_all_label"
         Me.financal_asset_all_label.Size = New System.Drawing.Size(74, 12)
-        Me.financal_asset_all_label.TabIndex = 1
+        Me.financal_asset_all_label.TabIndex = 0
         Me.financal_asset_all_label.Text = "金融資産合計"
         '
         'financal_asset_all
         '
         Me.financal_asset_all.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Fampattblf1BindingSource, "fin_all", True))
-        Me.financal_asset_all.Location = New System.Drawing.Point(111, 3)
+        Me.financal_asset_all.Location = New System.Drawing.Point(79, 3)
         Me.financal_asset_all.Name = "financal_asset_all"
         Me.financal_asset_all.ReadOnly = True
         Me.financal_asset_all.Size = New System.Drawing.Size(90, 19)
-        Me.financal_asset_all.TabIndex = 2
+        Me.financal_asset_all.TabIndex = 1
+        '
+        'man_label1
+        '
+        Me.man_label1.AutoSize = True
+        Me.man_label1.Location = New System.Drawing.Point(175, 7)
+        Me.man_label1.Name = "man_label1"
+        Me.man_label1.Size = New System.Drawing.Size(26, 12)
+        Me.man_label1.TabIndex = 2
+        Me.man_label1.Text = "万円"
         '
         'real_estete_panel
         '
@@ -2861,6 +3061,7 @@ Partial Class Form1
         'loan_group
         '
         Me.loan_group.Controls.Add(Me.loan_chk)
+        Me.loan_group.Controls.Add(Me.loan_allyear_label)
         Me.loan_group.Controls.Add(Me.loan_allyear_text)
         Me.loan_group.Controls.Add(Me.loan_datalist)
         Me.loan_group.Location = New System.Drawing.Point(3, 3)
@@ -2881,14 +3082,23 @@ Partial Class Form1
         Me.loan_chk.Text = "該当なし"
         Me.loan_chk.UseVisualStyleBackColor = True
         '
+        'loan_allyear_label
+        '
+        Me.loan_allyear_label.AutoSize = True
+        Me.loan_allyear_label.Location = New System.Drawing.Point(77, 22)
+        Me.loan_allyear_label.Name = "loan_allyear_label"
+        Me.loan_allyear_label.Size = New System.Drawing.Size(50, 12)
+        Me.loan_allyear_label.TabIndex = 1
+        Me.loan_allyear_label.Text = "年間合計"
+        '
         'loan_allyear_text
         '
         Me.loan_allyear_text.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Fampattblf1BindingSource, "loan_all", True))
-        Me.loan_allyear_text.Location = New System.Drawing.Point(77, 18)
+        Me.loan_allyear_text.Location = New System.Drawing.Point(129, 18)
         Me.loan_allyear_text.Name = "loan_allyear_text"
         Me.loan_allyear_text.ReadOnly = True
         Me.loan_allyear_text.Size = New System.Drawing.Size(90, 19)
-        Me.loan_allyear_text.TabIndex = 1
+        Me.loan_allyear_text.TabIndex = 2
         '
         'loan_datalist
         '
@@ -2900,7 +3110,7 @@ Partial Class Form1
         Me.loan_datalist.Name = "loan_datalist"
         Me.loan_datalist.RowTemplate.Height = 21
         Me.loan_datalist.Size = New System.Drawing.Size(951, 130)
-        Me.loan_datalist.TabIndex = 2
+        Me.loan_datalist.TabIndex = 3
         '
         'loan_mno_colum
         '
@@ -3071,7 +3281,7 @@ Partial Class Form1
         Me.life_ins_cont_colum.HeaderText = "契約者"
         Me.life_ins_cont_colum.Name = "life_ins_cont_colum"
         Me.life_ins_cont_colum.ValueMember = "fam_name"
-        Me.life_ins_cont_colum.Width = 60
+        Me.life_ins_cont_colum.Width = 90
         '
         'life_ins_insure_colum
         '
@@ -3081,7 +3291,7 @@ Partial Class Form1
         Me.life_ins_insure_colum.HeaderText = "被保険者"
         Me.life_ins_insure_colum.Name = "life_ins_insure_colum"
         Me.life_ins_insure_colum.ValueMember = "fam_name"
-        Me.life_ins_insure_colum.Width = 66
+        Me.life_ins_insure_colum.Width = 90
         '
         'life_ins_recipi_colum
         '
@@ -3091,7 +3301,7 @@ Partial Class Form1
         Me.life_ins_recipi_colum.HeaderText = "受取人"
         Me.life_ins_recipi_colum.Name = "life_ins_recipi_colum"
         Me.life_ins_recipi_colum.ValueMember = "fam_name"
-        Me.life_ins_recipi_colum.Width = 60
+        Me.life_ins_recipi_colum.Width = 90
         '
         'life_ins_tax_colum
         '
@@ -3308,7 +3518,7 @@ Partial Class Form1
         Me.damage_ins_cont_colum.HeaderText = "契約者"
         Me.damage_ins_cont_colum.Name = "damage_ins_cont_colum"
         Me.damage_ins_cont_colum.ValueMember = "fam_name"
-        Me.damage_ins_cont_colum.Width = 60
+        Me.damage_ins_cont_colum.Width = 90
         '
         'damage_ins_insure_colum
         '
@@ -3318,7 +3528,7 @@ Partial Class Form1
         Me.damage_ins_insure_colum.HeaderText = "被保険者"
         Me.damage_ins_insure_colum.Name = "damage_ins_insure_colum"
         Me.damage_ins_insure_colum.ValueMember = "fam_name"
-        Me.damage_ins_insure_colum.Width = 66
+        Me.damage_ins_insure_colum.Width = 90
         '
         'damage_ins_recipi_colum
         '
@@ -3328,7 +3538,7 @@ Partial Class Form1
         Me.damage_ins_recipi_colum.HeaderText = "受取人"
         Me.damage_ins_recipi_colum.Name = "damage_ins_recipi_colum"
         Me.damage_ins_recipi_colum.ValueMember = "fam_name"
-        Me.damage_ins_recipi_colum.Width = 60
+        Me.damage_ins_recipi_colum.Width = 90
         '
         'damage_ins_cont_year_colum
         '
@@ -9079,176 +9289,6 @@ Partial Class Form1
         '
         Me.MoneyDataSet.DataSetName = "moneyDataSet"
         Me.MoneyDataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
-        '
-        'TableAdapterManager
-        '
-        Me.TableAdapterManager.all_income_tblTableAdapter = Me.All_income_tblTableAdapter
-        Me.TableAdapterManager.ano_imcome_tblTableAdapter = Me.Ano_imcome_tblTableAdapter
-        Me.TableAdapterManager.arrd_found_tblTableAdapter = Me.Arrd_found_tblTableAdapter
-        Me.TableAdapterManager.arrd_found_tbl1TableAdapter = Me.Arrd_found_tbl1TableAdapter
-        Me.TableAdapterManager.arrd_found_tbl2TableAdapter = Me.Arrd_found_tbl2TableAdapter
-        Me.TableAdapterManager.arrd_found_tbl3TableAdapter = Me.Arrd_found_tbl3TableAdapter
-        Me.TableAdapterManager.bus_bene_tblTableAdapter = Me.Bus_bene_tblTableAdapter
-        Me.TableAdapterManager.bus_bene_tbl1TableAdapter = Me.Bus_bene_tbl1TableAdapter
-        Me.TableAdapterManager.child_edu_tbl1TableAdapter = Me.Child_edu_tbl1TableAdapter
-        Me.TableAdapterManager.child_edu_tbl2TableAdapter = Me.Child_edu_tbl2TableAdapter
-        Me.TableAdapterManager.child_edu_tbl3TableAdapter = Me.Child_edu_tbl3TableAdapter
-        Me.TableAdapterManager.child_edu_tbl4TableAdapter = Me.Child_edu_tbl4TableAdapter
-        Me.TableAdapterManager.child_edu_tbl5TableAdapter = Me.Child_edu_tbl5TableAdapter
-        Me.TableAdapterManager.child_edu_tbl6TableAdapter = Me.Child_edu_tbl6TableAdapter
-        Me.TableAdapterManager.child_edu_tbl7TableAdapter = Me.Child_edu_tbl7TableAdapter
-        Me.TableAdapterManager.child_edu_tbl8TableAdapter = Me.Child_edu_tbl8TableAdapter
-        Me.TableAdapterManager.child_mar_tblTableAdapter = Me.Child_mar_tblTableAdapter
-        Me.TableAdapterManager.damage_ins_tblTableAdapter = Me.Damage_ins_tblTableAdapter
-        Me.TableAdapterManager.durable_goods_tblTableAdapter = Me.Durable_goods_tblTableAdapter
-        Me.TableAdapterManager.eme_ano_income_tblTableAdapter = Me.Eme_ano_income_tblTableAdapter
-        Me.TableAdapterManager.eme_chi_edu_tbl1_1TableAdapter = Me.Eme_chi_edu_tbl1_1TableAdapter
-        Me.TableAdapterManager.eme_chi_edu_tbl1_2TableAdapter = Me.Eme_chi_edu_tbl1_2TableAdapter
-        Me.TableAdapterManager.eme_chi_edu_tbl1_3TableAdapter = Me.Eme_chi_edu_tbl1_3TableAdapter
-        Me.TableAdapterManager.eme_chi_edu_tbl1_4TableAdapter = Me.Eme_chi_edu_tbl1_4TableAdapter
-        Me.TableAdapterManager.eme_chi_edu_tbl1_5TableAdapter = Me.Eme_chi_edu_tbl1_5TableAdapter
-        Me.TableAdapterManager.eme_chi_edu_tbl1_6TableAdapter = Me.Eme_chi_edu_tbl1_6TableAdapter
-        Me.TableAdapterManager.eme_chi_edu_tbl1_7TableAdapter = Me.Eme_chi_edu_tbl1_7TableAdapter
-        Me.TableAdapterManager.eme_chi_edu_tbl1_8TableAdapter = Me.Eme_chi_edu_tbl1_8TableAdapter
-        Me.TableAdapterManager.eme_chi_edu_tbl2_1TableAdapter = Me.Eme_chi_edu_tbl2_1TableAdapter
-        Me.TableAdapterManager.eme_chi_edu_tbl2_2TableAdapter = Me.Eme_chi_edu_tbl2_2TableAdapter
-        Me.TableAdapterManager.eme_chi_edu_tbl2_3TableAdapter = Me.Eme_chi_edu_tbl2_3TableAdapter
-        Me.TableAdapterManager.eme_chi_edu_tbl2_4TableAdapter = Me.Eme_chi_edu_tbl2_4TableAdapter
-        Me.TableAdapterManager.eme_chi_edu_tbl2_5TableAdapter = Me.Eme_chi_edu_tbl2_5TableAdapter
-        Me.TableAdapterManager.eme_chi_edu_tbl2_6TableAdapter = Me.Eme_chi_edu_tbl2_6TableAdapter
-        Me.TableAdapterManager.eme_chi_edu_tbl2_7TableAdapter = Me.Eme_chi_edu_tbl2_7TableAdapter
-        Me.TableAdapterManager.eme_chi_edu_tbl2_8TableAdapter = Me.Eme_chi_edu_tbl2_8TableAdapter
-        Me.TableAdapterManager.eme_chi_edu_tbl3_1TableAdapter = Me.Eme_chi_edu_tbl3_1TableAdapter
-        Me.TableAdapterManager.eme_chi_edu_tbl3_2TableAdapter = Me.Eme_chi_edu_tbl3_2TableAdapter
-        Me.TableAdapterManager.eme_chi_edu_tbl3_3TableAdapter = Me.Eme_chi_edu_tbl3_3TableAdapter
-        Me.TableAdapterManager.eme_chi_edu_tbl3_4TableAdapter = Me.Eme_chi_edu_tbl3_4TableAdapter
-        Me.TableAdapterManager.eme_chi_edu_tbl3_5TableAdapter = Me.Eme_chi_edu_tbl3_5TableAdapter
-        Me.TableAdapterManager.eme_chi_edu_tbl3_6TableAdapter = Me.Eme_chi_edu_tbl3_6TableAdapter
-        Me.TableAdapterManager.eme_chi_edu_tbl3_7TableAdapter = Me.Eme_chi_edu_tbl3_7TableAdapter
-        Me.TableAdapterManager.eme_chi_edu_tbl3_8TableAdapter = Me.Eme_chi_edu_tbl3_8TableAdapter
-        Me.TableAdapterManager.eme_chi_edu_tbl4_1TableAdapter = Me.Eme_chi_edu_tbl4_1TableAdapter
-        Me.TableAdapterManager.eme_chi_edu_tbl4_2TableAdapter = Me.Eme_chi_edu_tbl4_2TableAdapter
-        Me.TableAdapterManager.eme_chi_edu_tbl4_3TableAdapter = Me.Eme_chi_edu_tbl4_3TableAdapter
-        Me.TableAdapterManager.eme_chi_edu_tbl4_4TableAdapter = Me.Eme_chi_edu_tbl4_4TableAdapter
-        Me.TableAdapterManager.eme_chi_edu_tbl4_5TableAdapter = Me.Eme_chi_edu_tbl4_5TableAdapter
-        Me.TableAdapterManager.eme_chi_edu_tbl4_6TableAdapter = Me.Eme_chi_edu_tbl4_6TableAdapter
-        Me.TableAdapterManager.eme_chi_edu_tbl4_7TableAdapter = Me.Eme_chi_edu_tbl4_7TableAdapter
-        Me.TableAdapterManager.eme_chi_edu_tbl4_8TableAdapter = Me.Eme_chi_edu_tbl4_8TableAdapter
-        Me.TableAdapterManager.eme_chi_mar_tblTableAdapter = Me.Eme_chi_mar_tblTableAdapter
-        Me.TableAdapterManager.eme_chi_mar_tbl1TableAdapter = Me.Eme_chi_mar_tbl1TableAdapter
-        Me.TableAdapterManager.eme_chi_mar_tbl2TableAdapter = Me.Eme_chi_mar_tbl2TableAdapter
-        Me.TableAdapterManager.eme_chi_mar_tbl3TableAdapter = Me.Eme_chi_mar_tbl3TableAdapter
-        Me.TableAdapterManager.eme_damage_ins_tblTableAdapter = Me.Eme_damage_ins_tblTableAdapter
-        Me.TableAdapterManager.eme_dura_goods_tblTableAdapter = Me.Eme_dura_goods_tblTableAdapter
-        Me.TableAdapterManager.eme_dura_goods_tbl1TableAdapter = Me.Eme_dura_goods_tbl1TableAdapter
-        Me.TableAdapterManager.eme_dura_goods_tbl2TableAdapter = Me.Eme_dura_goods_tbl2TableAdapter
-        Me.TableAdapterManager.eme_dura_goods_tbl3TableAdapter = Me.Eme_dura_goods_tbl3TableAdapter
-        Me.TableAdapterManager.eme_house_tblTableAdapter = Me.Eme_house_tblTableAdapter
-        Me.TableAdapterManager.eme_house_tbl1TableAdapter = Me.Eme_house_tbl1TableAdapter
-        Me.TableAdapterManager.eme_house_tbl2TableAdapter = Me.Eme_house_tbl2TableAdapter
-        Me.TableAdapterManager.eme_house_tbl3TableAdapter = Me.Eme_house_tbl3TableAdapter
-        Me.TableAdapterManager.eme_leisure_tblTableAdapter = Me.Eme_leisure_tblTableAdapter
-        Me.TableAdapterManager.eme_leisure_tbl1TableAdapter = Me.Eme_leisure_tbl1TableAdapter
-        Me.TableAdapterManager.eme_leisure_tbl2TableAdapter = Me.Eme_leisure_tbl2TableAdapter
-        Me.TableAdapterManager.eme_leisure_tbl3TableAdapter = Me.Eme_leisure_tbl3TableAdapter
-        Me.TableAdapterManager.eme_life_ins_tblTableAdapter = Me.Eme_life_ins_tblTableAdapter
-        Me.TableAdapterManager.eme_loan_tblTableAdapter = Me.Eme_loan_tblTableAdapter
-        Me.TableAdapterManager.eme_re_interd_tblTableAdapter = Me.Eme_re_interd_tblTableAdapter
-        Me.TableAdapterManager.eme_second_life_tblTableAdapter = Me.Eme_second_life_tblTableAdapter
-        Me.TableAdapterManager.eme_second_life_tbl1TableAdapter = Me.Eme_second_life_tbl1TableAdapter
-        Me.TableAdapterManager.eme_second_life_tbl2TableAdapter = Me.Eme_second_life_tbl2TableAdapter
-        Me.TableAdapterManager.eme_second_life_tbl3TableAdapter = Me.Eme_second_life_tbl3TableAdapter
-        Me.TableAdapterManager.eme_soc_ins_tblTableAdapter = Me.Eme_soc_ins_tblTableAdapter
-        Me.TableAdapterManager.eme_tax_tblTableAdapter = Me.Eme_tax_tblTableAdapter
-        Me.TableAdapterManager.eme_tmp_income_tblTableAdapter = Me.Eme_tmp_income_tblTableAdapter
-        Me.TableAdapterManager.emergency_pat_tblTableAdapter = Me.Emergency_pat_tblTableAdapter
-        Me.TableAdapterManager.emergency_pat_tbl1TableAdapter = Me.Emergency_pat_tbl1TableAdapter
-        Me.TableAdapterManager.emergency_pat_tbl2TableAdapter = Me.Emergency_pat_tbl2TableAdapter
-        Me.TableAdapterManager.emergency_pat_tbl3TableAdapter = Me.Emergency_pat_tbl3TableAdapter
-        Me.TableAdapterManager.fam_pat_tblTableAdapter = Me.Fam_pat_tblTableAdapter
-        Me.TableAdapterManager.fam_stru_tblTableAdapter = Me.Fam_stru_tblTableAdapter
-        Me.TableAdapterManager.fin_asset_tblTableAdapter = Me.Fin_asset_tblTableAdapter
-        Me.TableAdapterManager.future_inc_tblTableAdapter = Me.Future_inc_tblTableAdapter
-        Me.TableAdapterManager.future_pay_tblTableAdapter = Me.Future_pay_tblTableAdapter
-        Me.TableAdapterManager.house_tblTableAdapter = Me.House_tblTableAdapter
-        Me.TableAdapterManager.leisure_tblTableAdapter = Me.Leisure_tblTableAdapter
-        Me.TableAdapterManager.life_ins_tblTableAdapter = Me.Life_ins_tblTableAdapter
-        Me.TableAdapterManager.loan_tblTableAdapter = Me.Loan_tblTableAdapter
-        Me.TableAdapterManager.oth_income_tblTableAdapter = Me.Oth_income_tblTableAdapter
-        Me.TableAdapterManager.payment_tblTableAdapter = Me.Payment_tblTableAdapter
-        Me.TableAdapterManager.re_interd_tblTableAdapter = Me.Re_interd_tblTableAdapter
-        Me.TableAdapterManager.real_estate_tblTableAdapter = Me.Real_estate_tblTableAdapter
-        Me.TableAdapterManager.second_life_tblTableAdapter = Me.Second_life_tblTableAdapter
-        Me.TableAdapterManager.soc_ins_tblTableAdapter = Me.Soc_ins_tblTableAdapter
-        Me.TableAdapterManager.surpen_fai_tblTableAdapter = Me.Surpen_fai_tblTableAdapter
-        Me.TableAdapterManager.surpen_fai_tbl1TableAdapter = Me.Surpen_fai_tbl1TableAdapter
-        Me.TableAdapterManager.tax_tblTableAdapter = Me.Tax_tblTableAdapter
-        Me.TableAdapterManager.tmp_imcome_tblTableAdapter = Me.Tmp_imcome_tblTableAdapter
-        Me.TableAdapterManager.UpdateOrder = MONEY_BALANCE_PLANNING.moneyDataSetTableAdapters.TableAdapterManager.UpdateOrderOption.InsertUpdateDelete
-        '
-        'Fam_stru_tblTableAdapter
-        '
-        Me.Fam_stru_tblTableAdapter.ClearBeforeFill = True
-        '
-        'Increase_budget_pay_tblTableAdapter
-        '
-        Me.Increase_budget_pay_tblTableAdapter.ClearBeforeFill = True
-        '
-        'Edu_mstTableAdapter
-        '
-        Me.Edu_mstTableAdapter.ClearBeforeFill = True
-        '
-        'Child_edu_tblTableAdapter
-        '
-        Me.Child_edu_tblTableAdapter.ClearBeforeFill = True
-        '
-        'Child_edu_tbl3BindingSource
-        '
-        Me.Child_edu_tbl3BindingSource.DataMember = "child_edu_tbl3"
-        Me.Child_edu_tbl3BindingSource.DataSource = Me.MoneyDataSet
-        '
-        'Child_edu_tbl3TableAdapter
-        '
-        Me.Child_edu_tbl3TableAdapter.ClearBeforeFill = True
-        '
-        'Child_edu_tbl4BindingSource
-        '
-        Me.Child_edu_tbl4BindingSource.DataMember = "child_edu_tbl4"
-        Me.Child_edu_tbl4BindingSource.DataSource = Me.MoneyDataSet
-        '
-        'Child_edu_tbl4TableAdapter
-        '
-        Me.Child_edu_tbl4TableAdapter.ClearBeforeFill = True
-        '
-        'Fam_pat_tblTableAdapter
-        '
-        Me.Fam_pat_tblTableAdapter.ClearBeforeFill = True
-        '
-        'Child_edu_tbl1TableAdapter
-        '
-        Me.Child_edu_tbl1TableAdapter.ClearBeforeFill = True
-        '
-        'Child_edu_tbl1BindingSource
-        '
-        Me.Child_edu_tbl1BindingSource.DataMember = "child_edu_tbl1"
-        Me.Child_edu_tbl1BindingSource.DataSource = Me.MoneyDataSet
-        '
-        'Eme_chi_edu_tblTableAdapter
-        '
-        Me.Eme_chi_edu_tblTableAdapter.ClearBeforeFill = True
-        '
-        'Eme_chi_edu_tbl4_6BindingSource
-        '
-        Me.Eme_chi_edu_tbl4_6BindingSource.DataMember = "eme_chi_edu_tbl4_6"
-        Me.Eme_chi_edu_tbl4_6BindingSource.DataSource = Me.MoneyDataSet
-        '
-        'Eme_chi_edu_tbl4_6TableAdapter
-        '
-        Me.Eme_chi_edu_tbl4_6TableAdapter.ClearBeforeFill = True
-        '
-        'Fin_asset_tbl1TableAdapter
-        '
-        Me.Fin_asset_tbl1TableAdapter.ClearBeforeFill = True
     End Sub
 
 End Class
