@@ -7,35 +7,836 @@ Partial Class Form1
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponentPart5()
         '
+        'subinc_child_mar_group
+        '
+        Me.subinc_child_mar_group.Controls.Add(Me.subinc_child_mar_chk)
+        Me.subinc_child_mar_group.Controls.Add(Me.subinc_child_mar_datalist)
+        Me.subinc_child_mar_group.Controls.Add(Me.subinc_child_mar_all_panel)
+        Me.subinc_child_mar_group.Location = New System.Drawing.Point(3, 3)
+        Me.subinc_child_mar_group.Name = "subinc_child_mar_group"
+        Me.subinc_child_mar_group.Size = New System.Drawing.Size(963, 211)
+        Me.subinc_child_mar_group.TabIndex = 0
+        Me.subinc_child_mar_group.TabStop = False
+        Me.subinc_child_mar_group.Text = " お子様への援助 "
+        '
+        'subinc_child_mar_chk
+        '
+        Me.subinc_child_mar_chk.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Emergencypattbl3BindingSource, "child_mar_chk", True))
+        Me.subinc_child_mar_chk.AutoSize = True
+        Me.subinc_child_mar_chk.Location = New System.Drawing.Point(6, 20)
+        Me.subinc_child_mar_chk.Name = "subinc_child_mar_chk"
+        Me.subinc_child_mar_chk.Size = New System.Drawing.Size(65, 16)
+        Me.subinc_child_mar_chk.TabIndex = 0
+        Me.subinc_child_mar_chk.Text = "該当なし"
+        Me.subinc_child_mar_chk.UseVisualStyleBackColor = True
+        '
+        'subinc_child_mar_datalist
+        '
+        Me.subinc_child_mar_datalist.AllowUserToResizeRows = False
+        Me.subinc_child_mar_datalist.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.subinc_child_mar_datalist.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.subincchildmar_fsno_colum, Me.subincchildmar_hopeaidage_colum, Me.DataGridViewTextBoxColumn45, Me.subincchildmar_hopeaidval_colum, Me.IdDataGridViewTextBoxColumn43, Me.subincchildmar_family_no_colum, Me.subincchildmar_fami_pat_no_colum, Me.ChildmarnoDataGridViewTextBoxColumn4, Me.subincchildmar_emergency_pat_no_colum})
+        Me.subinc_child_mar_datalist.DataSource = Me.Emechimartbl3BindingSource
+        Me.subinc_child_mar_datalist.Location = New System.Drawing.Point(6, 38)
+        Me.subinc_child_mar_datalist.Name = "subinc_child_mar_datalist"
+        Me.subinc_child_mar_datalist.RowTemplate.Height = 21
+        Me.subinc_child_mar_datalist.Size = New System.Drawing.Size(951, 130)
+        Me.subinc_child_mar_datalist.TabIndex = 1
+        '
+        'subincchildmar_fsno_colum
+        '
+        Me.subincchildmar_fsno_colum.DataSource = Me.FamstrutblchiBindingSource
+        Me.subincchildmar_fsno_colum.DataPropertyName = "child_mar_fs_no"
+        Me.subincchildmar_fsno_colum.DisplayMember = "fam_name"
+        Me.subincchildmar_fsno_colum.HeaderText = "お子様"
+        Me.subincchildmar_fsno_colum.Name = "subincchildmar_fsno_colum"
+        Me.subincchildmar_fsno_colum.ValueMember = "fam_name"
+        Me.subincchildmar_fsno_colum.Width = 90
+        '
+        'subincchildmar_hopeaidage_colum
+        '
+        Me.subincchildmar_hopeaidage_colum.DataPropertyName = "hope_aid_age"
+        Me.subincchildmar_hopeaidage_colum.HeaderText = "援助年齢"
+        Me.subincchildmar_hopeaidage_colum.Name = "subincchildmar_hopeaidage_colum"
+        Me.subincchildmar_hopeaidage_colum.Width = 66
+        '
+        'DataGridViewTextBoxColumn45
+        '
+        Me.DataGridViewTextBoxColumn45.DataPropertyName = "hope_aid_year"
+        Me.DataGridViewTextBoxColumn45.HeaderText = "援助年"
+        Me.DataGridViewTextBoxColumn45.Name = "DataGridViewTextBoxColumn45"
+        Me.DataGridViewTextBoxColumn45.Width = 60
+        '
+        'subincchildmar_hopeaidval_colum
+        '
+        Me.subincchildmar_hopeaidval_colum.DataPropertyName = "hope_aid_val"
+        Me.subincchildmar_hopeaidval_colum.HeaderText = "援助額"
+        Me.subincchildmar_hopeaidval_colum.Name = "subincchildmar_hopeaidval_colum"
+        Me.subincchildmar_hopeaidval_colum.Width = 60
+        '
+        'IdDataGridViewTextBoxColumn43
+        '
+        Me.IdDataGridViewTextBoxColumn43.DataPropertyName = "id"
+        Me.IdDataGridViewTextBoxColumn43.HeaderText = "id"
+        Me.IdDataGridViewTextBoxColumn43.Name = "IdDataGridViewTextBoxColumn43"
+        Me.IdDataGridViewTextBoxColumn43.Visible = False
+        '
+        'subincchildmar_family_no_colum
+        '
+        Me.subincchildmar_family_no_colum.DataPropertyName = "family_no"
+        Me.subincchildmar_family_no_colum.HeaderText = "family_no"
+        Me.subincchildmar_family_no_colum.Name = "subincchildmar_family_no_colum"
+        Me.subincchildmar_family_no_colum.Visible = False
+        '
+        'subincchildmar_fami_pat_no_colum
+        '
+        Me.subincchildmar_fami_pat_no_colum.DataPropertyName = "fami_pat_no"
+        Me.subincchildmar_fami_pat_no_colum.HeaderText = "fami_pat_no"
+        Me.subincchildmar_fami_pat_no_colum.Name = "subincchildmar_fami_pat_no_colum"
+        Me.subincchildmar_fami_pat_no_colum.Visible = False
+        '
+        'ChildmarnoDataGridViewTextBoxColumn4
+        '
+        Me.ChildmarnoDataGridViewTextBoxColumn4.DataPropertyName = "child_mar_no"
+        Me.ChildmarnoDataGridViewTextBoxColumn4.HeaderText = "child_mar_no"
+        Me.ChildmarnoDataGridViewTextBoxColumn4.Name = "ChildmarnoDataGridViewTextBoxColumn4"
+        Me.ChildmarnoDataGridViewTextBoxColumn4.Visible = False
+        '
+        'subincchildmar_emergency_pat_no_colum
+        '
+        Me.subincchildmar_emergency_pat_no_colum.DataPropertyName = "emergency_pat_no"
+        Me.subincchildmar_emergency_pat_no_colum.HeaderText = "emergency_pat_no"
+        Me.subincchildmar_emergency_pat_no_colum.Name = "subincchildmar_emergency_pat_no_colum"
+        Me.subincchildmar_emergency_pat_no_colum.Visible = False
+        '
+        'subinc_child_mar_all_panel
+        '
+        Me.subinc_child_mar_all_panel.Controls.Add(Me.subinc_child_mar_all_label)
+        Me.subinc_child_mar_all_panel.Controls.Add(Me.subinc_child_mar_all)
+        Me.subinc_child_mar_all_panel.Location = New System.Drawing.Point(6, 172)
+        Me.subinc_child_mar_all_panel.Name = "subinc_child_mar_all_panel"
+        Me.subinc_child_mar_all_panel.Size = New System.Drawing.Size(214, 29)
+        Me.subinc_child_mar_all_panel.TabIndex = 2
+        '
+        'subinc_child_mar_all_label
+        '
+        Me.subinc_child_mar_all_label.AutoSize = True
+        Me.subinc_child_mar_all_label.Location = New System.Drawing.Point(3, 7)
+        Me.subinc_child_mar_all_label.Name = "subinc_child_mar_all_label"
+        Me.subinc_child_mar_all_label.Size = New System.Drawing.Size(110, 12)
+        Me.subinc_child_mar_all_label.TabIndex = 0
+        Me.subinc_child_mar_all_label.Text = "お子様への援助合計"
+        '
+        'subinc_child_mar_all
+        '
+        Me.subinc_child_mar_all.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Emergencypattbl3BindingSource, "help_all", True))
+        Me.subinc_child_mar_all.Location = New System.Drawing.Point(115, 3)
+        Me.subinc_child_mar_all.Name = "subinc_child_mar_all"
+        Me.subinc_child_mar_all.ReadOnly = True
+        Me.subinc_child_mar_all.Size = New System.Drawing.Size(90, 19)
+        Me.subinc_child_mar_all.TabIndex = 1
+        '
+        'emergency_tab
+        '
+        Me.emergency_tab.Controls.Add(Me.surpen_fai_group)
+        Me.emergency_tab.Controls.Add(Me.surpen_fai_end_panel)
+        Me.emergency_tab.Controls.Add(Me.bus_bene_group)
+        Me.emergency_tab.Controls.Add(Me.eme_loan_group)
+        Me.emergency_tab.Controls.Add(Me.eme_loan_end_panel)
+        Me.emergency_tab.Controls.Add(Me.eme_life_ins_group)
+        Me.emergency_tab.Controls.Add(Me.eme_damage_ins_group)
+        Me.emergency_tab.Controls.Add(Me.eme_damege_ins_end_panel)
+        Me.emergency_tab.Controls.Add(Me.eme_ins_all_panel)
+        Me.emergency_tab.Controls.Add(Me.eme_re_interd_panel)
+        Me.emergency_tab.Controls.Add(Me.eme_tmp_income_panel)
+        Me.emergency_tab.Controls.Add(Me.eme_tmp_income_end_panel)
+        Me.emergency_tab.Controls.Add(Me.eme_ano_income_panel)
+        Me.emergency_tab.Controls.Add(Me.eme_ano_income_end_panel)
+        Me.emergency_tab.Controls.Add(Me.eme_soc_ins_panel)
+        Me.emergency_tab.Controls.Add(Me.eme_tax_panel)
+        Me.emergency_tab.Controls.Add(Me.eme_tax_end_panel)
+        Me.emergency_tab.Controls.Add(Me.eme_income_all_panel)
+        Me.emergency_tab.AutoScroll = True
+        Me.emergency_tab.Location = New System.Drawing.Point(4, 22)
+        Me.emergency_tab.Name = "emergency_tab"
+        Me.emergency_tab.Size = New System.Drawing.Size(1000, 474)
+        Me.emergency_tab.TabIndex = 14
+        Me.emergency_tab.Text = "もしもの時"
+        Me.emergency_tab.UseVisualStyleBackColor = True
+        '
+        'surpen_fai_group
+        '
+        Me.surpen_fai_group.Controls.Add(Me.surpen_fai_chk)
+        Me.surpen_fai_group.Controls.Add(Me.retirement1_btn)
+        Me.surpen_fai_group.Controls.Add(Me.retirement2_btn)
+        Me.surpen_fai_group.Controls.Add(Me.surpen_fai_datalist2)
+        Me.surpen_fai_group.Controls.Add(Me.surpen_fai_datalist1)
+        Me.surpen_fai_group.Location = New System.Drawing.Point(3, 3)
+        Me.surpen_fai_group.Name = "surpen_fai_group"
+        Me.surpen_fai_group.Size = New System.Drawing.Size(975, 319)
+        Me.surpen_fai_group.TabIndex = 0
+        Me.surpen_fai_group.TabStop = False
+        Me.surpen_fai_group.Text = " 障害＆遺族厚生年金計算用 "
+        '
+        'surpen_fai_chk
+        '
+        Me.surpen_fai_chk.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Fampattblf1BindingSource, "surpen_fai_chk", True))
+        Me.surpen_fai_chk.AutoSize = True
+        Me.surpen_fai_chk.Location = New System.Drawing.Point(6, 20)
+        Me.surpen_fai_chk.Name = "surpen_fai_chk"
+        Me.surpen_fai_chk.Size = New System.Drawing.Size(65, 16)
+        Me.surpen_fai_chk.TabIndex = 0
+        Me.surpen_fai_chk.Text = "該当なし"
+        Me.surpen_fai_chk.UseVisualStyleBackColor = True
+        '
+        'retirement1_btn
+        '
+        Me.retirement1_btn.Location = New System.Drawing.Point(77, 18)
+        Me.retirement1_btn.Name = "retirement1_btn"
+        Me.retirement1_btn.Size = New System.Drawing.Size(110, 23)
+        Me.retirement1_btn.TabIndex = 1
+        Me.retirement1_btn.Text = "年金計算（本人）"
+        Me.retirement1_btn.UseVisualStyleBackColor = True
+        '
+        'retirement2_btn
+        '
+        Me.retirement2_btn.Location = New System.Drawing.Point(193, 18)
+        Me.retirement2_btn.Name = "retirement2_btn"
+        Me.retirement2_btn.Size = New System.Drawing.Size(122, 23)
+        Me.retirement2_btn.TabIndex = 2
+        Me.retirement2_btn.Text = "年金計算（配偶者）"
+        Me.retirement2_btn.UseVisualStyleBackColor = True
+        '
+        'surpen_fai_datalist2
+        '
+        Me.surpen_fai_datalist2.AllowUserToResizeRows = False
+        Me.surpen_fai_datalist2.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.surpen_fai_datalist2.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.surpenfai_fsno_colum2, Me.surpenfai_monaveearn_colum2, Me.surpenfai_inspensionage_colum2, Me.DataGridViewTextBoxColumn13, Me.DataGridViewTextBoxColumn14, Me.surpenfai_taxable_colum2, Me.DataGridViewTextBoxColumn29, Me.surpenfai_family_no_colum2, Me.surpenfai_fami_pat_no_colum2, Me.surpenfai_surpen_fai_no_colum2, Me.IdDataGridViewTextBoxColumn4})
+        Me.surpen_fai_datalist2.DataSource = Me.Surpenfaitbl1BindingSource
+        Me.surpen_fai_datalist2.Location = New System.Drawing.Point(6, 45)
+        Me.surpen_fai_datalist2.Name = "surpen_fai_datalist2"
+        Me.surpen_fai_datalist2.RowTemplate.Height = 21
+        Me.surpen_fai_datalist2.Size = New System.Drawing.Size(963, 130)
+        Me.surpen_fai_datalist2.TabIndex = 3
+        '
+        'surpenfai_fsno_colum2
+        '
+        Me.surpenfai_fsno_colum2.DataPropertyName = "surpen_fai_fs_no"
+        Me.surpenfai_fsno_colum2.HeaderText = "対象者"
+        Me.surpenfai_fsno_colum2.Name = "surpenfai_fsno_colum2"
+        Me.surpenfai_fsno_colum2.Width = 90
+        '
+        'surpenfai_monaveearn_colum2
+        '
+        Me.surpenfai_monaveearn_colum2.DataPropertyName = "mon_ave_earn"
+        Me.surpenfai_monaveearn_colum2.HeaderText = "平均標準報酬月額"
+        Me.surpenfai_monaveearn_colum2.Name = "surpenfai_monaveearn_colum2"
+        Me.surpenfai_monaveearn_colum2.Width = 110
+        '
+        'surpenfai_inspensionage_colum2
+        '
+        Me.surpenfai_inspensionage_colum2.DataPropertyName = "ins_pension_age"
+        Me.surpenfai_inspensionage_colum2.HeaderText = "被保険者期間"
+        Me.surpenfai_inspensionage_colum2.Name = "surpenfai_inspensionage_colum2"
+        Me.surpenfai_inspensionage_colum2.Width = 90
+        '
+        'DataGridViewTextBoxColumn13
+        '
+        Me.DataGridViewTextBoxColumn13.DataPropertyName = "mon_ave_earn2"
+        Me.DataGridViewTextBoxColumn13.HeaderText = "平均標準報酬額"
+        Me.DataGridViewTextBoxColumn13.Name = "DataGridViewTextBoxColumn13"
+        Me.DataGridViewTextBoxColumn13.Width = 102
+        '
+        'DataGridViewTextBoxColumn14
+        '
+        Me.DataGridViewTextBoxColumn14.DataPropertyName = "ins_pension_age2"
+        Me.DataGridViewTextBoxColumn14.HeaderText = "被保険者期間２"
+        Me.DataGridViewTextBoxColumn14.Name = "DataGridViewTextBoxColumn14"
+        Me.DataGridViewTextBoxColumn14.Width = 102
+        '
+        'surpenfai_taxable_colum2
+        '
+        Me.surpenfai_taxable_colum2.DataSource = Me.YesnomstBindingSource
+        Me.surpenfai_taxable_colum2.DataPropertyName = "taxable"
+        Me.surpenfai_taxable_colum2.DisplayMember = "yesno"
+        Me.surpenfai_taxable_colum2.HeaderText = "課税区分"
+        Me.surpenfai_taxable_colum2.Name = "surpenfai_taxable_colum2"
+        Me.surpenfai_taxable_colum2.ValueMember = "yesno"
+        Me.surpenfai_taxable_colum2.Width = 66
+        '
+        'DataGridViewTextBoxColumn29
+        '
+        Me.DataGridViewTextBoxColumn29.DataPropertyName = "slide_rate"
+        Me.DataGridViewTextBoxColumn29.HeaderText = "スライド率"
+        Me.DataGridViewTextBoxColumn29.Name = "DataGridViewTextBoxColumn29"
+        Me.DataGridViewTextBoxColumn29.Width = 78
+        '
+        'surpenfai_family_no_colum2
+        '
+        Me.surpenfai_family_no_colum2.DataPropertyName = "family_no"
+        Me.surpenfai_family_no_colum2.HeaderText = "family_no"
+        Me.surpenfai_family_no_colum2.Name = "surpenfai_family_no_colum2"
+        Me.surpenfai_family_no_colum2.Visible = False
+        '
+        'surpenfai_fami_pat_no_colum2
+        '
+        Me.surpenfai_fami_pat_no_colum2.DataPropertyName = "fami_pat_no"
+        Me.surpenfai_fami_pat_no_colum2.HeaderText = "fami_pat_no"
+        Me.surpenfai_fami_pat_no_colum2.Name = "surpenfai_fami_pat_no_colum2"
+        Me.surpenfai_fami_pat_no_colum2.Visible = False
+        '
+        'surpenfai_surpen_fai_no_colum2
+        '
+        Me.surpenfai_surpen_fai_no_colum2.DataPropertyName = "surpen_fai_no"
+        Me.surpenfai_surpen_fai_no_colum2.HeaderText = "surpen_fai_no"
+        Me.surpenfai_surpen_fai_no_colum2.Name = "surpenfai_surpen_fai_no_colum2"
+        Me.surpenfai_surpen_fai_no_colum2.Visible = False
+        '
+        'IdDataGridViewTextBoxColumn4
+        '
+        Me.IdDataGridViewTextBoxColumn4.DataPropertyName = "id"
+        Me.IdDataGridViewTextBoxColumn4.HeaderText = "id"
+        Me.IdDataGridViewTextBoxColumn4.Name = "IdDataGridViewTextBoxColumn4"
+        Me.IdDataGridViewTextBoxColumn4.Visible = False
+        '
+        'surpen_fai_datalist1
+        '
+        Me.surpen_fai_datalist1.AllowUserToResizeRows = False
+        Me.surpen_fai_datalist1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.surpen_fai_datalist1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.surpenfai_fsno_colum1, Me.surpenfai_monaveearn_colum1, Me.surpenfai_inspension_colum1, Me.mon_ave_earn2, Me.ins_pension_age2, Me.surpenfai_taxable_colum1, Me.DataGridViewTextBoxColumn28, Me.surpenfai_family_no_colum1, Me.surpenfai_fami_pat_no_colum1, Me.surpenfai_surpen_fai_no_colum1, Me.IdDataGridViewTextBoxColumn5})
+        Me.surpen_fai_datalist1.DataSource = Me.SurpenfaitblBindingSource
+        Me.surpen_fai_datalist1.Location = New System.Drawing.Point(6, 179)
+        Me.surpen_fai_datalist1.Name = "surpen_fai_datalist1"
+        Me.surpen_fai_datalist1.RowTemplate.Height = 21
+        Me.surpen_fai_datalist1.Size = New System.Drawing.Size(963, 130)
+        Me.surpen_fai_datalist1.TabIndex = 4
+        '
+        'surpenfai_fsno_colum1
+        '
+        Me.surpenfai_fsno_colum1.DataPropertyName = "surpen_fai_fs_no"
+        Me.surpenfai_fsno_colum1.HeaderText = "対象者"
+        Me.surpenfai_fsno_colum1.Name = "surpenfai_fsno_colum1"
+        Me.surpenfai_fsno_colum1.Width = 90
+        '
+        'surpenfai_monaveearn_colum1
+        '
+        Me.surpenfai_monaveearn_colum1.DataPropertyName = "mon_ave_earn"
+        Me.surpenfai_monaveearn_colum1.HeaderText = "平均標準報酬月額"
+        Me.surpenfai_monaveearn_colum1.Name = "surpenfai_monaveearn_colum1"
+        Me.surpenfai_monaveearn_colum1.Width = 110
+        '
+        'surpenfai_inspension_colum1
+        '
+        Me.surpenfai_inspension_colum1.DataPropertyName = "ins_pension_age"
+        Me.surpenfai_inspension_colum1.HeaderText = "被保険者期間"
+        Me.surpenfai_inspension_colum1.Name = "surpenfai_inspension_colum1"
+        Me.surpenfai_inspension_colum1.Width = 90
+        '
+        'mon_ave_earn2
+        '
+        Me.mon_ave_earn2.DataPropertyName = "mon_ave_earn2"
+        Me.mon_ave_earn2.HeaderText = "平均標準報酬額"
+        Me.mon_ave_earn2.Name = "mon_ave_earn2"
+        Me.mon_ave_earn2.Width = 102
+        '
+        'ins_pension_age2
+        '
+        Me.ins_pension_age2.DataPropertyName = "ins_pension_age2"
+        Me.ins_pension_age2.HeaderText = "被保険者期間２"
+        Me.ins_pension_age2.Name = "ins_pension_age2"
+        Me.ins_pension_age2.Width = 102
+        '
+        'surpenfai_taxable_colum1
+        '
+        Me.surpenfai_taxable_colum1.DataSource = Me.YesnomstBindingSource
+        Me.surpenfai_taxable_colum1.DataPropertyName = "taxable"
+        Me.surpenfai_taxable_colum1.DisplayMember = "yesno"
+        Me.surpenfai_taxable_colum1.HeaderText = "課税区分"
+        Me.surpenfai_taxable_colum1.Name = "surpenfai_taxable_colum1"
+        Me.surpenfai_taxable_colum1.ValueMember = "yesno"
+        Me.surpenfai_taxable_colum1.Width = 66
+        '
+        'DataGridViewTextBoxColumn28
+        '
+        Me.DataGridViewTextBoxColumn28.DataPropertyName = "slide_rate"
+        Me.DataGridViewTextBoxColumn28.HeaderText = "スライド率"
+        Me.DataGridViewTextBoxColumn28.Name = "DataGridViewTextBoxColumn28"
+        Me.DataGridViewTextBoxColumn28.Width = 78
+        '
+        'surpenfai_family_no_colum1
+        '
+        Me.surpenfai_family_no_colum1.DataPropertyName = "family_no"
+        Me.surpenfai_family_no_colum1.HeaderText = "family_no"
+        Me.surpenfai_family_no_colum1.Name = "surpenfai_family_no_colum1"
+        Me.surpenfai_family_no_colum1.Visible = False
+        '
+        'surpenfai_fami_pat_no_colum1
+        '
+        Me.surpenfai_fami_pat_no_colum1.DataPropertyName = "fami_pat_no"
+        Me.surpenfai_fami_pat_no_colum1.HeaderText = "fami_pat_no"
+        Me.surpenfai_fami_pat_no_colum1.Name = "surpenfai_fami_pat_no_colum1"
+        Me.surpenfai_fami_pat_no_colum1.Visible = False
+        '
+        'surpenfai_surpen_fai_no_colum1
+        '
+        Me.surpenfai_surpen_fai_no_colum1.DataPropertyName = "surpen_fai_no"
+        Me.surpenfai_surpen_fai_no_colum1.HeaderText = "surpen_fai_no"
+        Me.surpenfai_surpen_fai_no_colum1.Name = "surpenfai_surpen_fai_no_colum1"
+        Me.surpenfai_surpen_fai_no_colum1.Visible = False
+        '
+        'IdDataGridViewTextBoxColumn5
+        '
+        Me.IdDataGridViewTextBoxColumn5.DataPropertyName = "id"
+        Me.IdDataGridViewTextBoxColumn5.HeaderText = "id"
+        Me.IdDataGridViewTextBoxColumn5.Name = "IdDataGridViewTextBoxColumn5"
+        Me.IdDataGridViewTextBoxColumn5.Visible = False
+        '
+        'surpen_fai_end_panel
+        '
+        Me.surpen_fai_end_panel.Location = New System.Drawing.Point(3, 326)
+        Me.surpen_fai_end_panel.Name = "surpen_fai_end_panel"
+        Me.surpen_fai_end_panel.Size = New System.Drawing.Size(975, 2)
+        Me.surpen_fai_end_panel.TabIndex = 1
+        '
+        'bus_bene_group
+        '
+        Me.bus_bene_group.Controls.Add(Me.bus_bene_chk)
+        Me.bus_bene_group.Controls.Add(Me.TableLayoutPanel3)
+        Me.bus_bene_group.Controls.Add(Me.Panel130)
+        Me.bus_bene_group.Controls.Add(Me.bus_bene_panel)
+        Me.bus_bene_group.Controls.Add(Me.bus_bene_panel2)
+        Me.bus_bene_group.Location = New System.Drawing.Point(3, 332)
+        Me.bus_bene_group.Name = "bus_bene_group"
+        Me.bus_bene_group.Size = New System.Drawing.Size(975, 120)
+        Me.bus_bene_group.TabIndex = 2
+        Me.bus_bene_group.TabStop = False
+        Me.bus_bene_group.Text = " 企業手当て "
+        '
+        'bus_bene_chk
+        '
+        Me.bus_bene_chk.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Fampattblf1BindingSource, "bus_bene_chk", True))
+        Me.bus_bene_chk.AutoSize = True
+        Me.bus_bene_chk.Location = New System.Drawing.Point(6, 20)
+        Me.bus_bene_chk.Name = "bus_bene_chk"
+        Me.bus_bene_chk.Size = New System.Drawing.Size(65, 16)
+        Me.bus_bene_chk.TabIndex = 0
+        Me.bus_bene_chk.Text = "該当なし"
+        Me.bus_bene_chk.UseVisualStyleBackColor = True
+        '
+        'TableLayoutPanel3
+        '
+        Me.TableLayoutPanel3.ColumnCount = 8
+        Me.TableLayoutPanel3.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 57.0!))
+        Me.TableLayoutPanel3.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 14.29!))
+        Me.TableLayoutPanel3.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 14.29!))
+        Me.TableLayoutPanel3.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 14.29!))
+        Me.TableLayoutPanel3.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 14.29!))
+        Me.TableLayoutPanel3.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 14.29!))
+        Me.TableLayoutPanel3.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 14.29!))
+        Me.TableLayoutPanel3.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 14.29!))
+        Me.TableLayoutPanel3.Controls.Add(Me.Bus_bene_fs_no_label, 1, 0)
+        Me.TableLayoutPanel3.Controls.Add(Me.Death_retire_20_label, 2, 0)
+        Me.TableLayoutPanel3.Controls.Add(Me.Death_retire_30_label, 3, 0)
+        Me.TableLayoutPanel3.Controls.Add(Me.Death_retire_40_label, 4, 0)
+        Me.TableLayoutPanel3.Controls.Add(Me.Death_retire_50_label, 5, 0)
+        Me.TableLayoutPanel3.Controls.Add(Me.Bedrid_yea_val_label, 6, 0)
+        Me.TableLayoutPanel3.Controls.Add(Me.Bedrid_bene_year_label, 7, 0)
+        Me.TableLayoutPanel3.RowCount = 1
+        Me.TableLayoutPanel3.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 16.0!))
+        Me.TableLayoutPanel3.Location = New System.Drawing.Point(6, 38)
+        Me.TableLayoutPanel3.Name = "TableLayoutPanel3"
+        Me.TableLayoutPanel3.Size = New System.Drawing.Size(827, 16)
+        Me.TableLayoutPanel3.TabIndex = 1
+        '
+        'Bus_bene_fs_no_label
+        '
+        Me.Bus_bene_fs_no_label.AutoSize = True
+        Me.Bus_bene_fs_no_label.Location = New System.Drawing.Point(60, 2)
+        Me.Bus_bene_fs_no_label.Name = "Bus_bene_fs_no_label"
+        Me.Bus_bene_fs_no_label.Size = New System.Drawing.Size(108, 12)
+        Me.Bus_bene_fs_no_label.TabIndex = 0
+        Me.Bus_bene_fs_no_label.Text = "対象者"
+        '
+        'Death_retire_20_label
+        '
+        Me.Death_retire_20_label.AutoSize = True
+        Me.Death_retire_20_label.Location = New System.Drawing.Point(170, 2)
+        Me.Death_retire_20_label.Name = "Death_retire_20_label"
+        Me.Death_retire_20_label.Size = New System.Drawing.Size(108, 12)
+        Me.Death_retire_20_label.TabIndex = 1
+        Me.Death_retire_20_label.Text = "死亡退職金（20代）"
+        '
+        'Death_retire_30_label
+        '
+        Me.Death_retire_30_label.AutoSize = True
+        Me.Death_retire_30_label.Location = New System.Drawing.Point(280, 2)
+        Me.Death_retire_30_label.Name = "Death_retire_30_label"
+        Me.Death_retire_30_label.Size = New System.Drawing.Size(108, 12)
+        Me.Death_retire_30_label.TabIndex = 2
+        Me.Death_retire_30_label.Text = "死亡退職金（30代）"
+        '
+        'Death_retire_40_label
+        '
+        Me.Death_retire_40_label.AutoSize = True
+        Me.Death_retire_40_label.Location = New System.Drawing.Point(390, 2)
+        Me.Death_retire_40_label.Name = "Death_retire_40_label"
+        Me.Death_retire_40_label.Size = New System.Drawing.Size(108, 12)
+        Me.Death_retire_40_label.TabIndex = 3
+        Me.Death_retire_40_label.Text = "死亡退職金（40代）"
+        '
+        'Death_retire_50_label
+        '
+        Me.Death_retire_50_label.AutoSize = True
+        Me.Death_retire_50_label.Location = New System.Drawing.Point(500, 2)
+        Me.Death_retire_50_label.Name = "Death_retire_50_label"
+        Me.Death_retire_50_label.Size = New System.Drawing.Size(108, 12)
+        Me.Death_retire_50_label.TabIndex = 4
+        Me.Death_retire_50_label.Text = "死亡退職金（50代）"
+        '
+        'Bedrid_yea_val_label
+        '
+        Me.Bedrid_yea_val_label.AutoSize = True
+        Me.Bedrid_yea_val_label.Location = New System.Drawing.Point(610, 2)
+        Me.Bedrid_yea_val_label.Name = "Bedrid_yea_val_label"
+        Me.Bedrid_yea_val_label.Size = New System.Drawing.Size(108, 12)
+        Me.Bedrid_yea_val_label.TabIndex = 5
+        Me.Bedrid_yea_val_label.Text = "就業不能給付年額"
+        '
+        'Bedrid_bene_year_label
+        '
+        Me.Bedrid_bene_year_label.AutoSize = True
+        Me.Bedrid_bene_year_label.Location = New System.Drawing.Point(720, 2)
+        Me.Bedrid_bene_year_label.Name = "Bedrid_bene_year_label"
+        Me.Bedrid_bene_year_label.Size = New System.Drawing.Size(108, 12)
+        Me.Bedrid_bene_year_label.TabIndex = 6
+        Me.Bedrid_bene_year_label.Text = "給付年数"
+        '
+        'Panel130
+        '
+        Me.Panel130.Location = New System.Drawing.Point(0, 0)
+        Me.Panel130.Name = "Panel130"
+        Me.Panel130.Size = New System.Drawing.Size(1, 1)
+        Me.Panel130.TabIndex = 2
+        Me.Panel130.Visible = False
+        '
+        'bus_bene_panel
+        '
+        Me.bus_bene_panel.Controls.Add(Me.Bedrid_yea_valTextBox1)
+        Me.bus_bene_panel.Controls.Add(Me.Bus_bene_fs_noTextBox1)
+        Me.bus_bene_panel.Controls.Add(Me.Bedrid_bene_yearTextBox1)
+        Me.bus_bene_panel.Controls.Add(Me.Death_retire_50TextBox1)
+        Me.bus_bene_panel.Controls.Add(Me.Death_retire_40TextBox1)
+        Me.bus_bene_panel.Controls.Add(Me.Death_retire_30TextBox1)
+        Me.bus_bene_panel.Controls.Add(Me.Death_retire_20TextBox1)
+        Me.bus_bene_panel.Controls.Add(Me.Bedrid_bene_val_label)
+        Me.bus_bene_panel.Location = New System.Drawing.Point(6, 58)
+        Me.bus_bene_panel.Name = "bus_bene_panel"
+        Me.bus_bene_panel.Size = New System.Drawing.Size(963, 24)
+        Me.bus_bene_panel.TabIndex = 3
+        '
+        'Bedrid_yea_valTextBox1
+        '
+        Me.Bedrid_yea_valTextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BusbenetblBindingSource, "bedrid_yea_val", True))
+        Me.Bedrid_yea_valTextBox1.Location = New System.Drawing.Point(610, 2)
+        Me.Bedrid_yea_valTextBox1.Name = "Bedrid_yea_valTextBox1"
+        Me.Bedrid_yea_valTextBox1.Size = New System.Drawing.Size(100, 19)
+        Me.Bedrid_yea_valTextBox1.TabIndex = 0
+        '
+        'Bus_bene_fs_noTextBox1
+        '
+        Me.Bus_bene_fs_noTextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BusbenetblBindingSource, "bus_bene_fs_no", True))
+        Me.Bus_bene_fs_noTextBox1.Location = New System.Drawing.Point(60, 2)
+        Me.Bus_bene_fs_noTextBox1.Name = "Bus_bene_fs_noTextBox1"
+        Me.Bus_bene_fs_noTextBox1.Size = New System.Drawing.Size(100, 19)
+        Me.Bus_bene_fs_noTextBox1.TabIndex = 1
+        '
+        'Bedrid_bene_yearTextBox1
+        '
+        Me.Bedrid_bene_yearTextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BusbenetblBindingSource, "bedrid_bene_year", True))
+        Me.Bedrid_bene_yearTextBox1.Location = New System.Drawing.Point(720, 2)
+        Me.Bedrid_bene_yearTextBox1.Name = "Bedrid_bene_yearTextBox1"
+        Me.Bedrid_bene_yearTextBox1.Size = New System.Drawing.Size(100, 19)
+        Me.Bedrid_bene_yearTextBox1.TabIndex = 2
+        '
+        'Death_retire_50TextBox1
+        '
+        Me.Death_retire_50TextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BusbenetblBindingSource, "death_retire_50", True))
+        Me.Death_retire_50TextBox1.Location = New System.Drawing.Point(500, 2)
+        Me.Death_retire_50TextBox1.Name = "Death_retire_50TextBox1"
+        Me.Death_retire_50TextBox1.Size = New System.Drawing.Size(100, 19)
+        Me.Death_retire_50TextBox1.TabIndex = 3
+        '
+        'Death_retire_40TextBox1
+        '
+        Me.Death_retire_40TextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BusbenetblBindingSource, "death_retire_40", True))
+        Me.Death_retire_40TextBox1.Location = New System.Drawing.Point(390, 2)
+        Me.Death_retire_40TextBox1.Name = "Death_retire_40TextBox1"
+        Me.Death_retire_40TextBox1.Size = New System.Drawing.Size(100, 19)
+        Me.Death_retire_40TextBox1.TabIndex = 4
+        '
+        'Death_retire_30TextBox1
+        '
+        Me.Death_retire_30TextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BusbenetblBindingSource, "death_retire_30", True))
+        Me.Death_retire_30TextBox1.Location = New System.Drawing.Point(280, 2)
+        Me.Death_retire_30TextBox1.Name = "Death_retire_30TextBox1"
+        Me.Death_retire_30TextBox1.Size = New System.Drawing.Size(100, 19)
+        Me.Death_retire_30TextBox1.TabIndex = 5
+        '
+        'Death_retire_20TextBox1
+        '
+        Me.Death_retire_20TextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BusbenetblBindingSource, "death_retire_20", True))
+        Me.Death_retire_20TextBox1.Location = New System.Drawing.Point(170, 2)
+        Me.Death_retire_20TextBox1.Name = "Death_retire_20TextBox1"
+        Me.Death_retire_20TextBox1.Size = New System.Drawing.Size(100, 19)
+        Me.Death_retire_20TextBox1.TabIndex = 6
+        '
+        'Bedrid_bene_val_label
+        '
+        Me.Bedrid_bene_val_label.AutoSize = True
+        Me.Bedrid_bene_val_label.Location = New System.Drawing.Point(3, 6)
+        Me.Bedrid_bene_val_label.Name = "Bedrid_bene_val_label"
+        Me.Bedrid_bene_val_label.Size = New System.Drawing.Size(50, 12)
+        Me.Bedrid_bene_val_label.TabIndex = 7
+        Me.Bedrid_bene_val_label.Text = "本人"
+        '
+        'bus_bene_panel2
+        '
+        Me.bus_bene_panel2.Controls.Add(Me.Bedrid_yea_yearTextBox2)
+        Me.bus_bene_panel2.Controls.Add(Me.Death_retire_50TextBox2)
+        Me.bus_bene_panel2.Controls.Add(Me.Death_retire_40TextBox2)
+        Me.bus_bene_panel2.Controls.Add(Me.Death_retire_30TextBox2)
+        Me.bus_bene_panel2.Controls.Add(Me.Bedrid_yea_valTextBox2)
+        Me.bus_bene_panel2.Controls.Add(Me.Death_retire_20TextBox2)
+        Me.bus_bene_panel2.Controls.Add(Me.Bus_bene_fs_noTextBox2)
+        Me.bus_bene_panel2.Controls.Add(Me.Bedrid_bene_val_label2)
+        Me.bus_bene_panel2.Location = New System.Drawing.Point(6, 86)
+        Me.bus_bene_panel2.Name = "bus_bene_panel2"
+        Me.bus_bene_panel2.Size = New System.Drawing.Size(963, 24)
+        Me.bus_bene_panel2.TabIndex = 4
+        '
+        'Bedrid_yea_yearTextBox2
+        '
+        Me.Bedrid_yea_yearTextBox2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Busbenetbl1BindingSource, "bedrid_bene_year", True))
+        Me.Bedrid_yea_yearTextBox2.Location = New System.Drawing.Point(720, 2)
+        Me.Bedrid_yea_yearTextBox2.Name = "Bedrid_yea_yearTextBox2"
+        Me.Bedrid_yea_yearTextBox2.Size = New System.Drawing.Size(100, 19)
+        Me.Bedrid_yea_yearTextBox2.TabIndex = 0
+        '
+        'Death_retire_50TextBox2
+        '
+        Me.Death_retire_50TextBox2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Busbenetbl1BindingSource, "death_retire_50", True))
+        Me.Death_retire_50TextBox2.Location = New System.Drawing.Point(500, 2)
+        Me.Death_retire_50TextBox2.Name = "Death_retire_50TextBox2"
+        Me.Death_retire_50TextBox2.Size = New System.Drawing.Size(100, 19)
+        Me.Death_retire_50TextBox2.TabIndex = 1
+        '
+        'Death_retire_40TextBox2
+        '
+        Me.Death_retire_40TextBox2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Busbenetbl1BindingSource, "death_retire_40", True))
+        Me.Death_retire_40TextBox2.Location = New System.Drawing.Point(390, 2)
+        Me.Death_retire_40TextBox2.Name = "Death_retire_40TextBox2"
+        Me.Death_retire_40TextBox2.Size = New System.Drawing.Size(100, 19)
+        Me.Death_retire_40TextBox2.TabIndex = 2
+        '
+        'Death_retire_30TextBox2
+        '
+        Me.Death_retire_30TextBox2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Busbenetbl1BindingSource, "death_retire_30", True))
+        Me.Death_retire_30TextBox2.Location = New System.Drawing.Point(280, 2)
+        Me.Death_retire_30TextBox2.Name = "Death_retire_30TextBox2"
+        Me.Death_retire_30TextBox2.Size = New System.Drawing.Size(100, 19)
+        Me.Death_retire_30TextBox2.TabIndex = 3
+        '
+        'Bedrid_yea_valTextBox2
+        '
+        Me.Bedrid_yea_valTextBox2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Busbenetbl1BindingSource, "bedrid_yea_val", True))
+        Me.Bedrid_yea_valTextBox2.Location = New System.Drawing.Point(610, 2)
+        Me.Bedrid_yea_valTextBox2.Name = "Bedrid_yea_valTextBox2"
+        Me.Bedrid_yea_valTextBox2.Size = New System.Drawing.Size(100, 19)
+        Me.Bedrid_yea_valTextBox2.TabIndex = 4
+        '
+        'Death_retire_20TextBox2
+        '
+        Me.Death_retire_20TextBox2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Busbenetbl1BindingSource, "death_retire_20", True))
+        Me.Death_retire_20TextBox2.Location = New System.Drawing.Point(170, 2)
+        Me.Death_retire_20TextBox2.Name = "Death_retire_20TextBox2"
+        Me.Death_retire_20TextBox2.Size = New System.Drawing.Size(100, 19)
+        Me.Death_retire_20TextBox2.TabIndex = 5
+        '
+        'Bus_bene_fs_noTextBox2
+        '
+        Me.Bus_bene_fs_noTextBox2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Busbenetbl1BindingSource, "bus_bene_fs_no", True))
+        Me.Bus_bene_fs_noTextBox2.Location = New System.Drawing.Point(60, 2)
+        Me.Bus_bene_fs_noTextBox2.Name = "Bus_bene_fs_noTextBox2"
+        Me.Bus_bene_fs_noTextBox2.Size = New System.Drawing.Size(100, 19)
+        Me.Bus_bene_fs_noTextBox2.TabIndex = 6
+        '
+        'Bedrid_bene_val_label2
+        '
+        Me.Bedrid_bene_val_label2.AutoSize = True
+        Me.Bedrid_bene_val_label2.Location = New System.Drawing.Point(3, 6)
+        Me.Bedrid_bene_val_label2.Name = "Bedrid_bene_val_label2"
+        Me.Bedrid_bene_val_label2.Size = New System.Drawing.Size(50, 12)
+        Me.Bedrid_bene_val_label2.TabIndex = 7
+        Me.Bedrid_bene_val_label2.Text = "配偶者"
+        '
+        'eme_loan_group
+        '
+        Me.eme_loan_group.Controls.Add(Me.eme_loan_chk)
+        Me.eme_loan_group.Controls.Add(Me.eme_loan_label)
+        Me.eme_loan_group.Controls.Add(Me.eme_loan_text)
+        Me.eme_loan_group.Controls.Add(Me.eme_loan_datalist)
+        Me.eme_loan_group.Location = New System.Drawing.Point(3, 456)
+        Me.eme_loan_group.Name = "eme_loan_group"
+        Me.eme_loan_group.Size = New System.Drawing.Size(975, 181)
+        Me.eme_loan_group.TabIndex = 3
+        Me.eme_loan_group.TabStop = False
+        Me.eme_loan_group.Text = " 住宅ローン以外のローン "
+        '
+        'eme_loan_chk
+        '
+        Me.eme_loan_chk.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Fampattblf1BindingSource, "eme_loan_chk", True))
+        Me.eme_loan_chk.AutoSize = True
+        Me.eme_loan_chk.Location = New System.Drawing.Point(6, 20)
+        Me.eme_loan_chk.Name = "eme_loan_chk"
+        Me.eme_loan_chk.Size = New System.Drawing.Size(65, 16)
+        Me.eme_loan_chk.TabIndex = 0
+        Me.eme_loan_chk.Text = "該当なし"
+        Me.eme_loan_chk.UseVisualStyleBackColor = True
+        '
+        'eme_loan_label
+        '
+        Me.eme_loan_label.AutoSize = True
+        Me.eme_loan_label.Location = New System.Drawing.Point(77, 22)
+        Me.eme_loan_label.Name = "eme_loan_label"
+        Me.eme_loan_label.Size = New System.Drawing.Size(62, 12)
+        Me.eme_loan_label.TabIndex = 1
+        Me.eme_loan_label.Text = "ローン合計"
+        '
+        'eme_loan_text
+        '
+        Me.eme_loan_text.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Fampattblf1BindingSource, "eme_loan_all", True))
+        Me.eme_loan_text.Location = New System.Drawing.Point(141, 18)
+        Me.eme_loan_text.Name = "eme_loan_text"
+        Me.eme_loan_text.ReadOnly = True
+        Me.eme_loan_text.Size = New System.Drawing.Size(90, 19)
+        Me.eme_loan_text.TabIndex = 2
+        '
+        'eme_loan_datalist
+        '
+        Me.eme_loan_datalist.AllowUserToResizeRows = False
+        Me.eme_loan_datalist.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.eme_loan_datalist.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.emeloan_mno_colum, Me.emeloan_nominee_colum, Me.emeloan_originalloan_colum, Me.emeloan_lender_colum, Me.repayment_mno, Me.emeloan_borrowrate_colum, Me.emeloan_repaystart_colum, Me.emeloan_repayend_colum, Me.emeloan_annualpay_colum, Me.emeloan_selshouldselmno_colum, Me.emeloan_sposhouldselmno_colum, Me.emeloan_selincapselmno_colum, Me.emeloan_spoincapselmno_colum, Me.IdDataGridViewTextBoxColumn20, Me.emeloan_family_no_colum, Me.emeloan_fami_pat_no_colum, Me.EmeloannoDataGridViewTextBoxColumn})
+        Me.eme_loan_datalist.DataSource = Me.EmeloantblBindingSource
+        Me.eme_loan_datalist.Location = New System.Drawing.Point(6, 41)
+        Me.eme_loan_datalist.Name = "eme_loan_datalist"
+        Me.eme_loan_datalist.RowTemplate.Height = 21
+        Me.eme_loan_datalist.Size = New System.Drawing.Size(963, 130)
+        Me.eme_loan_datalist.TabIndex = 3
+        '
+        'emeloan_mno_colum
+        '
+        Me.emeloan_mno_colum.DataPropertyName = "loan_mno"
+        Me.emeloan_mno_colum.HeaderText = "ローン種類"
+        Me.emeloan_mno_colum.Name = "emeloan_mno_colum"
+        Me.emeloan_mno_colum.Width = 78
+        '
+        'emeloan_nominee_colum
+        '
+        Me.emeloan_nominee_colum.DataPropertyName = "nominee"
+        Me.emeloan_nominee_colum.HeaderText = "名義人"
+        Me.emeloan_nominee_colum.Name = "emeloan_nominee_colum"
+        Me.emeloan_nominee_colum.Width = 60
+        '
+        'emeloan_originalloan_colum
+        '
+        Me.emeloan_originalloan_colum.DataPropertyName = "original_loan"
+        Me.emeloan_originalloan_colum.HeaderText = "当初借入額"
+        Me.emeloan_originalloan_colum.Name = "emeloan_originalloan_colum"
+        Me.emeloan_originalloan_colum.Width = 78
+        '
+        'emeloan_lender_colum
+        '
+        Me.emeloan_lender_colum.DataPropertyName = "lender"
+        Me.emeloan_lender_colum.HeaderText = "借入先"
+        Me.emeloan_lender_colum.Name = "emeloan_lender_colum"
+        Me.emeloan_lender_colum.Width = 60
+        '
+        'repayment_mno
+        '
+        Me.repayment_mno.DataSource = Me.RepaymentmstBindingSource
+        Me.repayment_mno.DataPropertyName = "repayment_mno"
+        Me.repayment_mno.DisplayMember = "repayment"
+        Me.repayment_mno.HeaderText = "返済方法"
+        Me.repayment_mno.Name = "repayment_mno"
+        Me.repayment_mno.ValueMember = "repayment"
+        Me.repayment_mno.Width = 66
+        '
+        'emeloan_borrowrate_colum
+        '
+        Me.emeloan_borrowrate_colum.DataPropertyName = "borrow_rate"
+        Me.emeloan_borrowrate_colum.HeaderText = "借入金利"
+        Me.emeloan_borrowrate_colum.Name = "emeloan_borrowrate_colum"
+        Me.emeloan_borrowrate_colum.Width = 66
+        '
+        'emeloan_repaystart_colum
+        '
+        Me.emeloan_repaystart_colum.DataPropertyName = "repay_start"
+        Me.emeloan_repaystart_colum.HeaderText = "返済開始"
+        Me.emeloan_repaystart_colum.Name = "emeloan_repaystart_colum"
+        Me.emeloan_repaystart_colum.Width = 66
+        '
+        'emeloan_repayend_colum
+        '
+        Me.emeloan_repayend_colum.DataPropertyName = "repay_end"
+        Me.emeloan_repayend_colum.HeaderText = "返済終了"
+        Me.emeloan_repayend_colum.Name = "emeloan_repayend_colum"
+        Me.emeloan_repayend_colum.Width = 66
+        '
+        'emeloan_annualpay_colum
+        '
+        Me.emeloan_annualpay_colum.DataPropertyName = "annual_pay"
+        Me.emeloan_annualpay_colum.HeaderText = "年間返済額"
+        Me.emeloan_annualpay_colum.Name = "emeloan_annualpay_colum"
+        Me.emeloan_annualpay_colum.Width = 78
+        '
+        'emeloan_selshouldselmno_colum
+        '
+        Me.emeloan_selshouldselmno_colum.DataSource = Me.IfselmstBindingSource
+        Me.emeloan_selshouldselmno_colum.DataPropertyName = "sel_should_sel_mno"
+        Me.emeloan_selshouldselmno_colum.DisplayMember = "if_sel_name"
+        Me.emeloan_selshouldselmno_colum.HeaderText = "本人万が一"
+        Me.emeloan_selshouldselmno_colum.Name = "emeloan_selshouldselmno_colum"
+        Me.emeloan_selshouldselmno_colum.ValueMember = "if_sel_name"
+        Me.emeloan_selshouldselmno_colum.Width = 78
+        '
         'emeloan_sposhouldselmno_colum
         '
         Me.emeloan_sposhouldselmno_colum.DataSource = Me.IfselmstBindingSource
         Me.emeloan_sposhouldselmno_colum.DataPropertyName = "spo_should_sel_mno"
         Me.emeloan_sposhouldselmno_colum.DisplayMember = "if_sel_name"
-        Me.emeloan_sposhouldselmno_colum.HeaderText = "配万が一"
+        Me.emeloan_sposhouldselmno_colum.HeaderText = "配偶者万が一"
         Me.emeloan_sposhouldselmno_colum.Name = "emeloan_sposhouldselmno_colum"
         Me.emeloan_sposhouldselmno_colum.ValueMember = "if_sel_name"
-        Me.emeloan_sposhouldselmno_colum.Width = 66
+        Me.emeloan_sposhouldselmno_colum.Width = 90
         '
         'emeloan_selincapselmno_colum
         '
         Me.emeloan_selincapselmno_colum.DataSource = Me.IfselmstBindingSource
         Me.emeloan_selincapselmno_colum.DataPropertyName = "sel_incap_sel_mno"
         Me.emeloan_selincapselmno_colum.DisplayMember = "if_sel_name"
-        Me.emeloan_selincapselmno_colum.HeaderText = "本就労不能"
+        Me.emeloan_selincapselmno_colum.HeaderText = "本人就労不能"
         Me.emeloan_selincapselmno_colum.Name = "emeloan_selincapselmno_colum"
         Me.emeloan_selincapselmno_colum.ValueMember = "if_sel_name"
-        Me.emeloan_selincapselmno_colum.Width = 78
+        Me.emeloan_selincapselmno_colum.Width = 90
         '
         'emeloan_spoincapselmno_colum
         '
         Me.emeloan_spoincapselmno_colum.DataSource = Me.IfselmstBindingSource
         Me.emeloan_spoincapselmno_colum.DataPropertyName = "spo_incap_sel_mno"
         Me.emeloan_spoincapselmno_colum.DisplayMember = "if_sel_name"
-        Me.emeloan_spoincapselmno_colum.HeaderText = "配就労不能"
+        Me.emeloan_spoincapselmno_colum.HeaderText = "配偶者就労不能"
         Me.emeloan_spoincapselmno_colum.Name = "emeloan_spoincapselmno_colum"
         Me.emeloan_spoincapselmno_colum.ValueMember = "if_sel_name"
-        Me.emeloan_spoincapselmno_colum.Width = 78
+        Me.emeloan_spoincapselmno_colum.Width = 102
         '
         'IdDataGridViewTextBoxColumn20
         '
@@ -110,9 +911,9 @@ Partial Class Form1
         'emelifeins_licompanymno_colum
         '
         Me.emelifeins_licompanymno_colum.DataPropertyName = "li_company_mno"
-        Me.emelifeins_licompanymno_colum.HeaderText = "保険会社"
+        Me.emelifeins_licompanymno_colum.HeaderText = "保険会社名"
         Me.emelifeins_licompanymno_colum.Name = "emelifeins_licompanymno_colum"
-        Me.emelifeins_licompanymno_colum.Width = 66
+        Me.emelifeins_licompanymno_colum.Width = 78
         '
         'emelifeins_litypemno_colum
         '
@@ -132,7 +933,7 @@ Partial Class Form1
         Me.emelifeins_contfsno_colum.HeaderText = "契約者"
         Me.emelifeins_contfsno_colum.Name = "emelifeins_contfsno_colum"
         Me.emelifeins_contfsno_colum.ValueMember = "fam_name"
-        Me.emelifeins_contfsno_colum.Width = 60
+        Me.emelifeins_contfsno_colum.Width = 90
         '
         'emelifeins_insurefsno_colum
         '
@@ -142,7 +943,7 @@ Partial Class Form1
         Me.emelifeins_insurefsno_colum.HeaderText = "被保険者"
         Me.emelifeins_insurefsno_colum.Name = "emelifeins_insurefsno_colum"
         Me.emelifeins_insurefsno_colum.ValueMember = "fam_name"
-        Me.emelifeins_insurefsno_colum.Width = 66
+        Me.emelifeins_insurefsno_colum.Width = 90
         '
         'emelifeins_recipifsno_colum
         '
@@ -152,7 +953,7 @@ Partial Class Form1
         Me.emelifeins_recipifsno_colum.HeaderText = "受取人"
         Me.emelifeins_recipifsno_colum.Name = "emelifeins_recipifsno_colum"
         Me.emelifeins_recipifsno_colum.ValueMember = "fam_name"
-        Me.emelifeins_recipifsno_colum.Width = 60
+        Me.emelifeins_recipifsno_colum.Width = 90
         '
         'emelifeins_litaxmno_colum
         '
@@ -188,9 +989,9 @@ Partial Class Form1
         'emelifeins_securityamount_colum
         '
         Me.emelifeins_securityamount_colum.DataPropertyName = "security_amount"
-        Me.emelifeins_securityamount_colum.HeaderText = "保障額"
+        Me.emelifeins_securityamount_colum.HeaderText = "保険金額"
         Me.emelifeins_securityamount_colum.Name = "emelifeins_securityamount_colum"
-        Me.emelifeins_securityamount_colum.Width = 60
+        Me.emelifeins_securityamount_colum.Width = 66
         '
         'emelifeins_annualpremium_colum
         '
@@ -204,40 +1005,40 @@ Partial Class Form1
         Me.emelifeins_selshouldselmno_colum.DataSource = Me.IfselmstBindingSource
         Me.emelifeins_selshouldselmno_colum.DataPropertyName = "sel_should_sel_mno"
         Me.emelifeins_selshouldselmno_colum.DisplayMember = "if_sel_name"
-        Me.emelifeins_selshouldselmno_colum.HeaderText = "本万が一"
+        Me.emelifeins_selshouldselmno_colum.HeaderText = "本人万が一"
         Me.emelifeins_selshouldselmno_colum.Name = "emelifeins_selshouldselmno_colum"
         Me.emelifeins_selshouldselmno_colum.ValueMember = "if_sel_name"
-        Me.emelifeins_selshouldselmno_colum.Width = 66
+        Me.emelifeins_selshouldselmno_colum.Width = 78
         '
         'emelifeins_sposhouldselmno_colum
         '
         Me.emelifeins_sposhouldselmno_colum.DataSource = Me.IfselmstBindingSource
         Me.emelifeins_sposhouldselmno_colum.DataPropertyName = "spo_should_sel_mno"
         Me.emelifeins_sposhouldselmno_colum.DisplayMember = "if_sel_name"
-        Me.emelifeins_sposhouldselmno_colum.HeaderText = "配万が一"
+        Me.emelifeins_sposhouldselmno_colum.HeaderText = "配偶者万が一"
         Me.emelifeins_sposhouldselmno_colum.Name = "emelifeins_sposhouldselmno_colum"
         Me.emelifeins_sposhouldselmno_colum.ValueMember = "if_sel_name"
-        Me.emelifeins_sposhouldselmno_colum.Width = 66
+        Me.emelifeins_sposhouldselmno_colum.Width = 90
         '
         'emelifeins_seleincapselmno_colum
         '
         Me.emelifeins_seleincapselmno_colum.DataSource = Me.IfselmstBindingSource
         Me.emelifeins_seleincapselmno_colum.DataPropertyName = "sel_incap_sel_mno"
         Me.emelifeins_seleincapselmno_colum.DisplayMember = "if_sel_name"
-        Me.emelifeins_seleincapselmno_colum.HeaderText = "本就労不能"
+        Me.emelifeins_seleincapselmno_colum.HeaderText = "本人就労不能"
         Me.emelifeins_seleincapselmno_colum.Name = "emelifeins_seleincapselmno_colum"
         Me.emelifeins_seleincapselmno_colum.ValueMember = "if_sel_name"
-        Me.emelifeins_seleincapselmno_colum.Width = 78
+        Me.emelifeins_seleincapselmno_colum.Width = 90
         '
         'emelifeins_spoincapselmno_colum
         '
         Me.emelifeins_spoincapselmno_colum.DataSource = Me.IfselmstBindingSource
         Me.emelifeins_spoincapselmno_colum.DataPropertyName = "spo_incap_sel_mno"
         Me.emelifeins_spoincapselmno_colum.DisplayMember = "if_sel_name"
-        Me.emelifeins_spoincapselmno_colum.HeaderText = "配就労不能"
+        Me.emelifeins_spoincapselmno_colum.HeaderText = "配偶者就労不能"
         Me.emelifeins_spoincapselmno_colum.Name = "emelifeins_spoincapselmno_colum"
         Me.emelifeins_spoincapselmno_colum.ValueMember = "if_sel_name"
-        Me.emelifeins_spoincapselmno_colum.Width = 78
+        Me.emelifeins_spoincapselmno_colum.Width = 102
         '
         'IdDataGridViewTextBoxColumn19
         '
@@ -352,9 +1153,9 @@ Partial Class Form1
         'emedamageins_dacompanymno_colum
         '
         Me.emedamageins_dacompanymno_colum.DataPropertyName = "da_company_mno"
-        Me.emedamageins_dacompanymno_colum.HeaderText = "保険会社"
+        Me.emedamageins_dacompanymno_colum.HeaderText = "保険会社名"
         Me.emedamageins_dacompanymno_colum.Name = "emedamageins_dacompanymno_colum"
-        Me.emedamageins_dacompanymno_colum.Width = 66
+        Me.emedamageins_dacompanymno_colum.Width = 78
         '
         'emedamageins_datypemno_colum
         '
@@ -374,7 +1175,7 @@ Partial Class Form1
         Me.emedamageins_contfsno_colum.HeaderText = "契約者"
         Me.emedamageins_contfsno_colum.Name = "emedamageins_contfsno_colum"
         Me.emedamageins_contfsno_colum.ValueMember = "fam_name"
-        Me.emedamageins_contfsno_colum.Width = 60
+        Me.emedamageins_contfsno_colum.Width = 90
         '
         'emedamageins_insurefsno_colum
         '
@@ -384,7 +1185,7 @@ Partial Class Form1
         Me.emedamageins_insurefsno_colum.HeaderText = "被保険者"
         Me.emedamageins_insurefsno_colum.Name = "emedamageins_insurefsno_colum"
         Me.emedamageins_insurefsno_colum.ValueMember = "fam_name"
-        Me.emedamageins_insurefsno_colum.Width = 66
+        Me.emedamageins_insurefsno_colum.Width = 90
         '
         'emedamageins_recipifsno_colum
         '
@@ -394,7 +1195,7 @@ Partial Class Form1
         Me.emedamageins_recipifsno_colum.HeaderText = "受取人"
         Me.emedamageins_recipifsno_colum.Name = "emedamageins_recipifsno_colum"
         Me.emedamageins_recipifsno_colum.ValueMember = "fam_name"
-        Me.emedamageins_recipifsno_colum.Width = 60
+        Me.emedamageins_recipifsno_colum.Width = 90
         '
         'emedamageins_contyear_colum
         '
@@ -427,9 +1228,9 @@ Partial Class Form1
         'emedamageins_securityamount_colum
         '
         Me.emedamageins_securityamount_colum.DataPropertyName = "security_amount"
-        Me.emedamageins_securityamount_colum.HeaderText = "保障額"
+        Me.emedamageins_securityamount_colum.HeaderText = "保険金額"
         Me.emedamageins_securityamount_colum.Name = "emedamageins_securityamount_colum"
-        Me.emedamageins_securityamount_colum.Width = 60
+        Me.emedamageins_securityamount_colum.Width = 66
         '
         'emedamageins_annualpremium_colum
         '
@@ -443,40 +1244,40 @@ Partial Class Form1
         Me.emedamageins_selshouldselmno_colum.DataSource = Me.IfselmstBindingSource
         Me.emedamageins_selshouldselmno_colum.DataPropertyName = "sel_should_sel_mno"
         Me.emedamageins_selshouldselmno_colum.DisplayMember = "if_sel_name"
-        Me.emedamageins_selshouldselmno_colum.HeaderText = "本万が一"
+        Me.emedamageins_selshouldselmno_colum.HeaderText = "本人万が一"
         Me.emedamageins_selshouldselmno_colum.Name = "emedamageins_selshouldselmno_colum"
         Me.emedamageins_selshouldselmno_colum.ValueMember = "if_sel_name"
-        Me.emedamageins_selshouldselmno_colum.Width = 66
+        Me.emedamageins_selshouldselmno_colum.Width = 78
         '
         'emedamageins_sposhouldselmno_colum
         '
         Me.emedamageins_sposhouldselmno_colum.DataSource = Me.IfselmstBindingSource
         Me.emedamageins_sposhouldselmno_colum.DataPropertyName = "spo_should_sel_mno"
         Me.emedamageins_sposhouldselmno_colum.DisplayMember = "if_sel_name"
-        Me.emedamageins_sposhouldselmno_colum.HeaderText = "配万が一"
+        Me.emedamageins_sposhouldselmno_colum.HeaderText = "配偶者万が一"
         Me.emedamageins_sposhouldselmno_colum.Name = "emedamageins_sposhouldselmno_colum"
         Me.emedamageins_sposhouldselmno_colum.ValueMember = "if_sel_name"
-        Me.emedamageins_sposhouldselmno_colum.Width = 66
+        Me.emedamageins_sposhouldselmno_colum.Width = 90
         '
         'emedamageins_selincapselmno_colum
         '
         Me.emedamageins_selincapselmno_colum.DataSource = Me.IfselmstBindingSource
         Me.emedamageins_selincapselmno_colum.DataPropertyName = "sel_incap_sel_mno"
         Me.emedamageins_selincapselmno_colum.DisplayMember = "if_sel_name"
-        Me.emedamageins_selincapselmno_colum.HeaderText = "本就労不能"
+        Me.emedamageins_selincapselmno_colum.HeaderText = "本人就労不能"
         Me.emedamageins_selincapselmno_colum.Name = "emedamageins_selincapselmno_colum"
         Me.emedamageins_selincapselmno_colum.ValueMember = "if_sel_name"
-        Me.emedamageins_selincapselmno_colum.Width = 78
+        Me.emedamageins_selincapselmno_colum.Width = 90
         '
         'emedamageins_spoincapselmno_colum
         '
         Me.emedamageins_spoincapselmno_colum.DataSource = Me.IfselmstBindingSource
         Me.emedamageins_spoincapselmno_colum.DataPropertyName = "spo_incap_sel_mno"
         Me.emedamageins_spoincapselmno_colum.DisplayMember = "if_sel_name"
-        Me.emedamageins_spoincapselmno_colum.HeaderText = "配就労不能"
+        Me.emedamageins_spoincapselmno_colum.HeaderText = "配偶者就労不能"
         Me.emedamageins_spoincapselmno_colum.Name = "emedamageins_spoincapselmno_colum"
         Me.emedamageins_spoincapselmno_colum.ValueMember = "if_sel_name"
-        Me.emedamageins_spoincapselmno_colum.Width = 78
+        Me.emedamageins_spoincapselmno_colum.Width = 102
         '
         'emedamageins_family_no_colum
         '
@@ -642,7 +1443,7 @@ Partial Class Form1
         '
         Me.eme_re_interd_datalist.AllowUserToResizeRows = False
         Me.eme_re_interd_datalist.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.eme_re_interd_datalist.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.eme_reinterd_mno_colum, Me.eme_reinterd_fsno_colum, Me.eme_reinterd_startage_colum, Me.eme_reinterd_dispincome_colum, Me.eme_reinterd_endage_colum, Me.eme_reinterd_memo_colum, Me.sel_should_sel_mno, Me.spo_should_sel_mno, Me.sel_incap_sel_mno, Me.spo_incap_sel_mno, Me.eme_reinterd_family_no_colum, Me.eme_reinterd_fami_pat_no_colum})
+        Me.eme_re_interd_datalist.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.eme_reinterd_mno_colum, Me.eme_reinterd_fsno_colum, Me.eme_reinterd_startage_colum, Me.eme_reinterd_dispincome_colum, Me.eme_reinterd_endage_colum, Me.eme_reinterd_memo_colum, Me.sel_should_sel_mno, Me.spo_should_sel_mno, Me.sel_incap_sel_mno, Me.spo_incap_sel_mno, Me.eme_reinterd_family_no_colum, Me.eme_reinterd_fami_pat_no_colum, Me.IdDataGridViewTextBoxColumn10, Me.ReinterdnoDataGridViewTextBoxColumn1})
         Me.eme_re_interd_datalist.DataSource = Me.EmereinterdtblBindingSource
         Me.eme_re_interd_datalist.Location = New System.Drawing.Point(6, 38)
         Me.eme_re_interd_datalist.Name = "eme_re_interd_datalist"
@@ -668,7 +1469,7 @@ Partial Class Form1
         Me.eme_reinterd_fsno_colum.HeaderText = "対象者"
         Me.eme_reinterd_fsno_colum.Name = "eme_reinterd_fsno_colum"
         Me.eme_reinterd_fsno_colum.ValueMember = "fam_name"
-        Me.eme_reinterd_fsno_colum.Width = 60
+        Me.eme_reinterd_fsno_colum.Width = 90
         '
         'eme_reinterd_startage_colum
         '
@@ -703,40 +1504,40 @@ Partial Class Form1
         Me.sel_should_sel_mno.DataSource = Me.IfselmstBindingSource
         Me.sel_should_sel_mno.DataPropertyName = "sel_should_sel_mno"
         Me.sel_should_sel_mno.DisplayMember = "if_sel_name"
-        Me.sel_should_sel_mno.HeaderText = "本万が一"
+        Me.sel_should_sel_mno.HeaderText = "本人万が一"
         Me.sel_should_sel_mno.Name = "sel_should_sel_mno"
         Me.sel_should_sel_mno.ValueMember = "if_sel_name"
-        Me.sel_should_sel_mno.Width = 66
+        Me.sel_should_sel_mno.Width = 78
         '
         'spo_should_sel_mno
         '
         Me.spo_should_sel_mno.DataSource = Me.IfselmstBindingSource
         Me.spo_should_sel_mno.DataPropertyName = "spo_should_sel_mno"
         Me.spo_should_sel_mno.DisplayMember = "if_sel_name"
-        Me.spo_should_sel_mno.HeaderText = "配万が一"
+        Me.spo_should_sel_mno.HeaderText = "配偶者万が一"
         Me.spo_should_sel_mno.Name = "spo_should_sel_mno"
         Me.spo_should_sel_mno.ValueMember = "if_sel_name"
-        Me.spo_should_sel_mno.Width = 66
+        Me.spo_should_sel_mno.Width = 90
         '
         'sel_incap_sel_mno
         '
         Me.sel_incap_sel_mno.DataSource = Me.IfselmstBindingSource
         Me.sel_incap_sel_mno.DataPropertyName = "sel_incap_sel_mno"
         Me.sel_incap_sel_mno.DisplayMember = "if_sel_name"
-        Me.sel_incap_sel_mno.HeaderText = "本就労不能"
+        Me.sel_incap_sel_mno.HeaderText = "本人就労不能"
         Me.sel_incap_sel_mno.Name = "sel_incap_sel_mno"
         Me.sel_incap_sel_mno.ValueMember = "if_sel_name"
-        Me.sel_incap_sel_mno.Width = 78
+        Me.sel_incap_sel_mno.Width = 90
         '
         'spo_incap_sel_mno
         '
         Me.spo_incap_sel_mno.DataSource = Me.IfselmstBindingSource
         Me.spo_incap_sel_mno.DataPropertyName = "spo_incap_sel_mno"
         Me.spo_incap_sel_mno.DisplayMember = "if_sel_name"
-        Me.spo_incap_sel_mno.HeaderText = "配就労不能"
+        Me.spo_incap_sel_mno.HeaderText = "配偶者就労不能"
         Me.spo_incap_sel_mno.Name = "spo_incap_sel_mno"
         Me.spo_incap_sel_mno.ValueMember = "if_sel_name"
-        Me.spo_incap_sel_mno.Width = 78
+        Me.spo_incap_sel_mno.Width = 102
         '
         'eme_reinterd_family_no_colum
         '
@@ -751,6 +1552,20 @@ Partial Class Form1
         Me.eme_reinterd_fami_pat_no_colum.HeaderText = "fami_pat_no"
         Me.eme_reinterd_fami_pat_no_colum.Name = "eme_reinterd_fami_pat_no_colum"
         Me.eme_reinterd_fami_pat_no_colum.Visible = False
+        '
+        'IdDataGridViewTextBoxColumn10
+        '
+        Me.IdDataGridViewTextBoxColumn10.DataPropertyName = "id"
+        Me.IdDataGridViewTextBoxColumn10.HeaderText = "id"
+        Me.IdDataGridViewTextBoxColumn10.Name = "IdDataGridViewTextBoxColumn10"
+        Me.IdDataGridViewTextBoxColumn10.Visible = False
+        '
+        'ReinterdnoDataGridViewTextBoxColumn1
+        '
+        Me.ReinterdnoDataGridViewTextBoxColumn1.DataPropertyName = "re_interd_no"
+        Me.ReinterdnoDataGridViewTextBoxColumn1.HeaderText = "re_interd_no"
+        Me.ReinterdnoDataGridViewTextBoxColumn1.Name = "ReinterdnoDataGridViewTextBoxColumn1"
+        Me.ReinterdnoDataGridViewTextBoxColumn1.Visible = False
         '
         'eme_re_interd_all_panel
         '
@@ -854,7 +1669,7 @@ Partial Class Form1
         '
         Me.eme_tmp_income_datalist.AllowUserToResizeRows = False
         Me.eme_tmp_income_datalist.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.eme_tmp_income_datalist.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.eme_tmpincome_mno_colum, Me.eme_tmpincome_fsno_colum, Me.eme_tmpincome_startage_colum, Me.eme_tmpincome_dispincome_colum, Me.eme_tmpincome_memo_colum, Me.DataGridViewTextBoxColumn15, Me.DataGridViewTextBoxColumn16, Me.DataGridViewTextBoxColumn17, Me.DataGridViewTextBoxColumn18, Me.DataGridViewTextBoxColumn27, Me.eme_tmpincome_family_no_colum, Me.eme_tmpincome_fami_pat_no_colum})
+        Me.eme_tmp_income_datalist.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.eme_tmpincome_mno_colum, Me.eme_tmpincome_fsno_colum, Me.eme_tmpincome_startage_colum, Me.eme_tmpincome_dispincome_colum, Me.eme_tmpincome_memo_colum, Me.DataGridViewTextBoxColumn15, Me.DataGridViewTextBoxColumn16, Me.DataGridViewTextBoxColumn17, Me.DataGridViewTextBoxColumn18, Me.DataGridViewTextBoxColumn27, Me.eme_tmpincome_family_no_colum, Me.eme_tmpincome_fami_pat_no_colum, Me.TmpimcomenoDataGridViewTextBoxColumn1, Me.EndageDataGridViewTextBoxColumn1})
         Me.eme_tmp_income_datalist.DataSource = Me.EmetmpincometblBindingSource
         Me.eme_tmp_income_datalist.Location = New System.Drawing.Point(6, 38)
         Me.eme_tmp_income_datalist.Name = "eme_tmp_income_datalist"
@@ -880,7 +1695,7 @@ Partial Class Form1
         Me.eme_tmpincome_fsno_colum.HeaderText = "対象者"
         Me.eme_tmpincome_fsno_colum.Name = "eme_tmpincome_fsno_colum"
         Me.eme_tmpincome_fsno_colum.ValueMember = "fam_name"
-        Me.eme_tmpincome_fsno_colum.Width = 60
+        Me.eme_tmpincome_fsno_colum.Width = 90
         '
         'eme_tmpincome_startage_colum
         '
@@ -905,47 +1720,50 @@ Partial Class Form1
         '
         'DataGridViewTextBoxColumn15
         '
-        Me.DataGridViewTextBoxColumn15.DataPropertyName = "end_age"
-        Me.DataGridViewTextBoxColumn15.HeaderText = "終了年齢"
+        Me.DataGridViewTextBoxColumn15.DataSource = Me.IfselmstBindingSource
+        Me.DataGridViewTextBoxColumn15.DataPropertyName = "sel_should_sel_mno"
+        Me.DataGridViewTextBoxColumn15.DisplayMember = "if_sel_name"
+        Me.DataGridViewTextBoxColumn15.HeaderText = "本人万が一"
         Me.DataGridViewTextBoxColumn15.Name = "DataGridViewTextBoxColumn15"
-        Me.DataGridViewTextBoxColumn15.Width = 66
+        Me.DataGridViewTextBoxColumn15.ValueMember = "if_sel_name"
+        Me.DataGridViewTextBoxColumn15.Width = 78
         '
         'DataGridViewTextBoxColumn16
         '
         Me.DataGridViewTextBoxColumn16.DataSource = Me.IfselmstBindingSource
-        Me.DataGridViewTextBoxColumn16.DataPropertyName = "sel_should_sel_mno"
+        Me.DataGridViewTextBoxColumn16.DataPropertyName = "spo_should_sel_mno"
         Me.DataGridViewTextBoxColumn16.DisplayMember = "if_sel_name"
-        Me.DataGridViewTextBoxColumn16.HeaderText = "本万が一"
+        Me.DataGridViewTextBoxColumn16.HeaderText = "配偶者万が一"
         Me.DataGridViewTextBoxColumn16.Name = "DataGridViewTextBoxColumn16"
         Me.DataGridViewTextBoxColumn16.ValueMember = "if_sel_name"
-        Me.DataGridViewTextBoxColumn16.Width = 66
+        Me.DataGridViewTextBoxColumn16.Width = 90
         '
         'DataGridViewTextBoxColumn17
         '
         Me.DataGridViewTextBoxColumn17.DataSource = Me.IfselmstBindingSource
-        Me.DataGridViewTextBoxColumn17.DataPropertyName = "spo_should_sel_mno"
+        Me.DataGridViewTextBoxColumn17.DataPropertyName = "sel_incap_sel_mno"
         Me.DataGridViewTextBoxColumn17.DisplayMember = "if_sel_name"
-        Me.DataGridViewTextBoxColumn17.HeaderText = "配万が一"
+        Me.DataGridViewTextBoxColumn17.HeaderText = "本人就労不能"
         Me.DataGridViewTextBoxColumn17.Name = "DataGridViewTextBoxColumn17"
         Me.DataGridViewTextBoxColumn17.ValueMember = "if_sel_name"
-        Me.DataGridViewTextBoxColumn17.Width = 66
+        Me.DataGridViewTextBoxColumn17.Width = 90
         '
         'DataGridViewTextBoxColumn18
         '
         Me.DataGridViewTextBoxColumn18.DataSource = Me.IfselmstBindingSource
-        Me.DataGridViewTextBoxColumn18.DataPropertyName = "sel_incap_sel_mno"
+        Me.DataGridViewTextBoxColumn18.DataPropertyName = "spo_incap_sel_mno"
         Me.DataGridViewTextBoxColumn18.DisplayMember = "if_sel_name"
-        Me.DataGridViewTextBoxColumn18.HeaderText = "本就労不能"
+        Me.DataGridViewTextBoxColumn18.HeaderText = "配偶者就労不能"
         Me.DataGridViewTextBoxColumn18.Name = "DataGridViewTextBoxColumn18"
         Me.DataGridViewTextBoxColumn18.ValueMember = "if_sel_name"
-        Me.DataGridViewTextBoxColumn18.Width = 78
+        Me.DataGridViewTextBoxColumn18.Width = 102
         '
         'DataGridViewTextBoxColumn27
         '
-        Me.DataGridViewTextBoxColumn27.DataPropertyName = "spo_incap_sel_mno"
-        Me.DataGridViewTextBoxColumn27.HeaderText = "配就労不能"
+        Me.DataGridViewTextBoxColumn27.DataPropertyName = "id"
+        Me.DataGridViewTextBoxColumn27.HeaderText = "id"
         Me.DataGridViewTextBoxColumn27.Name = "DataGridViewTextBoxColumn27"
-        Me.DataGridViewTextBoxColumn27.Width = 78
+        Me.DataGridViewTextBoxColumn27.Visible = False
         '
         'eme_tmpincome_family_no_colum
         '
@@ -960,6 +1778,20 @@ Partial Class Form1
         Me.eme_tmpincome_fami_pat_no_colum.HeaderText = "fami_pat_no"
         Me.eme_tmpincome_fami_pat_no_colum.Name = "eme_tmpincome_fami_pat_no_colum"
         Me.eme_tmpincome_fami_pat_no_colum.Visible = False
+        '
+        'TmpimcomenoDataGridViewTextBoxColumn1
+        '
+        Me.TmpimcomenoDataGridViewTextBoxColumn1.DataPropertyName = "tmp_imcome_no"
+        Me.TmpimcomenoDataGridViewTextBoxColumn1.HeaderText = "tmp_imcome_no"
+        Me.TmpimcomenoDataGridViewTextBoxColumn1.Name = "TmpimcomenoDataGridViewTextBoxColumn1"
+        Me.TmpimcomenoDataGridViewTextBoxColumn1.Visible = False
+        '
+        'EndageDataGridViewTextBoxColumn1
+        '
+        Me.EndageDataGridViewTextBoxColumn1.DataPropertyName = "end_age"
+        Me.EndageDataGridViewTextBoxColumn1.HeaderText = "終了年齢"
+        Me.EndageDataGridViewTextBoxColumn1.Name = "EndageDataGridViewTextBoxColumn1"
+        Me.EndageDataGridViewTextBoxColumn1.Visible = False
         '
         'eme_tmp_income_all_panel
         '
@@ -1070,7 +1902,7 @@ Partial Class Form1
         '
         Me.eme_ano_income_datalist.AllowUserToResizeRows = False
         Me.eme_ano_income_datalist.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.eme_ano_income_datalist.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.eme_anoincome_name_colum, Me.eme_anoincome_fsno_colum, Me.eme_anoincome_startage_colum, Me.eme_anoincome_dispincome_colum, Me.eme_anoincome_endage_colum, Me.eme_anoincome_memo_colum, Me.DataGridViewTextBoxColumn23, Me.DataGridViewTextBoxColumn24, Me.DataGridViewTextBoxColumn25, Me.DataGridViewTextBoxColumn26})
+        Me.eme_ano_income_datalist.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.eme_anoincome_name_colum, Me.eme_anoincome_fsno_colum, Me.eme_anoincome_startage_colum, Me.eme_anoincome_dispincome_colum, Me.eme_anoincome_endage_colum, Me.eme_anoincome_memo_colum, Me.DataGridViewTextBoxColumn23, Me.DataGridViewTextBoxColumn24, Me.DataGridViewTextBoxColumn25, Me.DataGridViewTextBoxColumn26, Me.eme_anoincome_family_no_colum, Me.eme_anoincome_fami_pat_no_colum, Me.IdDataGridViewTextBoxColumn23, Me.AnoimcomenoDataGridViewTextBoxColumn1})
         Me.eme_ano_income_datalist.DataSource = Me.EmeanoincometblBindingSource
         Me.eme_ano_income_datalist.Location = New System.Drawing.Point(6, 38)
         Me.eme_ano_income_datalist.Name = "eme_ano_income_datalist"
@@ -1081,7 +1913,7 @@ Partial Class Form1
         'eme_anoincome_name_colum
         '
         Me.eme_anoincome_name_colum.DataPropertyName = "ano_imcome_mno"
-        Me.eme_anoincome_name_colum.HeaderText = "名称"
+        Me.eme_anoincome_name_colum.HeaderText = "収入名"
         Me.eme_anoincome_name_colum.Name = "eme_anoincome_name_colum"
         Me.eme_anoincome_name_colum.Width = 60
         '
@@ -1093,7 +1925,7 @@ Partial Class Form1
         Me.eme_anoincome_fsno_colum.HeaderText = "対象者"
         Me.eme_anoincome_fsno_colum.Name = "eme_anoincome_fsno_colum"
         Me.eme_anoincome_fsno_colum.ValueMember = "fam_name"
-        Me.eme_anoincome_fsno_colum.Width = 60
+        Me.eme_anoincome_fsno_colum.Width = 90
         '
         'eme_anoincome_startage_colum
         '
@@ -1128,40 +1960,68 @@ Partial Class Form1
         Me.DataGridViewTextBoxColumn23.DataSource = Me.IfselmstBindingSource
         Me.DataGridViewTextBoxColumn23.DataPropertyName = "sel_should_sel_mno"
         Me.DataGridViewTextBoxColumn23.DisplayMember = "if_sel_name"
-        Me.DataGridViewTextBoxColumn23.HeaderText = "本万が一"
+        Me.DataGridViewTextBoxColumn23.HeaderText = "本人万が一"
         Me.DataGridViewTextBoxColumn23.Name = "DataGridViewTextBoxColumn23"
         Me.DataGridViewTextBoxColumn23.ValueMember = "if_sel_name"
-        Me.DataGridViewTextBoxColumn23.Width = 66
+        Me.DataGridViewTextBoxColumn23.Width = 78
         '
         'DataGridViewTextBoxColumn24
         '
         Me.DataGridViewTextBoxColumn24.DataSource = Me.IfselmstBindingSource
         Me.DataGridViewTextBoxColumn24.DataPropertyName = "spo_should_sel_mno"
         Me.DataGridViewTextBoxColumn24.DisplayMember = "if_sel_name"
-        Me.DataGridViewTextBoxColumn24.HeaderText = "配万が一"
+        Me.DataGridViewTextBoxColumn24.HeaderText = "配偶者万が一"
         Me.DataGridViewTextBoxColumn24.Name = "DataGridViewTextBoxColumn24"
         Me.DataGridViewTextBoxColumn24.ValueMember = "if_sel_name"
-        Me.DataGridViewTextBoxColumn24.Width = 66
+        Me.DataGridViewTextBoxColumn24.Width = 90
         '
         'DataGridViewTextBoxColumn25
         '
         Me.DataGridViewTextBoxColumn25.DataSource = Me.IfselmstBindingSource
         Me.DataGridViewTextBoxColumn25.DataPropertyName = "sel_incap_sel_mno"
         Me.DataGridViewTextBoxColumn25.DisplayMember = "if_sel_name"
-        Me.DataGridViewTextBoxColumn25.HeaderText = "本就労不能"
+        Me.DataGridViewTextBoxColumn25.HeaderText = "本人就労不能"
         Me.DataGridViewTextBoxColumn25.Name = "DataGridViewTextBoxColumn25"
         Me.DataGridViewTextBoxColumn25.ValueMember = "if_sel_name"
-        Me.DataGridViewTextBoxColumn25.Width = 78
+        Me.DataGridViewTextBoxColumn25.Width = 90
         '
         'DataGridViewTextBoxColumn26
         '
         Me.DataGridViewTextBoxColumn26.DataSource = Me.IfselmstBindingSource
         Me.DataGridViewTextBoxColumn26.DataPropertyName = "spo_incap_sel_mno"
         Me.DataGridViewTextBoxColumn26.DisplayMember = "if_sel_name"
-        Me.DataGridViewTextBoxColumn26.HeaderText = "配就労不能"
+        Me.DataGridViewTextBoxColumn26.HeaderText = "配偶者就労不能"
         Me.DataGridViewTextBoxColumn26.Name = "DataGridViewTextBoxColumn26"
         Me.DataGridViewTextBoxColumn26.ValueMember = "if_sel_name"
-        Me.DataGridViewTextBoxColumn26.Width = 78
+        Me.DataGridViewTextBoxColumn26.Width = 102
+        '
+        'eme_anoincome_family_no_colum
+        '
+        Me.eme_anoincome_family_no_colum.DataPropertyName = "family_no"
+        Me.eme_anoincome_family_no_colum.HeaderText = "family_no"
+        Me.eme_anoincome_family_no_colum.Name = "eme_anoincome_family_no_colum"
+        Me.eme_anoincome_family_no_colum.Visible = False
+        '
+        'eme_anoincome_fami_pat_no_colum
+        '
+        Me.eme_anoincome_fami_pat_no_colum.DataPropertyName = "fami_pat_no"
+        Me.eme_anoincome_fami_pat_no_colum.HeaderText = "fami_pat_no"
+        Me.eme_anoincome_fami_pat_no_colum.Name = "eme_anoincome_fami_pat_no_colum"
+        Me.eme_anoincome_fami_pat_no_colum.Visible = False
+        '
+        'IdDataGridViewTextBoxColumn23
+        '
+        Me.IdDataGridViewTextBoxColumn23.DataPropertyName = "id"
+        Me.IdDataGridViewTextBoxColumn23.HeaderText = "id"
+        Me.IdDataGridViewTextBoxColumn23.Name = "IdDataGridViewTextBoxColumn23"
+        Me.IdDataGridViewTextBoxColumn23.Visible = False
+        '
+        'AnoimcomenoDataGridViewTextBoxColumn1
+        '
+        Me.AnoimcomenoDataGridViewTextBoxColumn1.DataPropertyName = "ano_imcome_no"
+        Me.AnoimcomenoDataGridViewTextBoxColumn1.HeaderText = "ano_imcome_no"
+        Me.AnoimcomenoDataGridViewTextBoxColumn1.Name = "AnoimcomenoDataGridViewTextBoxColumn1"
+        Me.AnoimcomenoDataGridViewTextBoxColumn1.Visible = False
         '
         'eme_ano_income_all_panel
         '
@@ -1272,6 +2132,7 @@ Partial Class Form1
         '
         Me.eme_soc_ins_datalist.AllowUserToResizeRows = False
         Me.eme_soc_ins_datalist.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.eme_soc_ins_datalist.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.emesocins_fsno_colum, Me.emesocins_socinsval_colum, Me.emesocins_growthrate_colum, Me.emesocins_startage_colum, Me.emesocins_endage_colum, Me.emesocins_selshouldselmno_colum, Me.emesocins_sposhouldselmno_colum, Me.emesocins_selincapselmno_colum, Me.emesocins_spoincapselmno_colum, Me.emesocins_family_no_colum, Me.emesocins_fami_pat_no_colum, Me.IdDataGridViewTextBoxColumn47, Me.SocinsnoDataGridViewTextBoxColumn1})
         Me.eme_soc_ins_datalist.DataSource = Me.EmesocinstblBindingSource
         Me.eme_soc_ins_datalist.Location = New System.Drawing.Point(6, 38)
         Me.eme_soc_ins_datalist.Name = "eme_soc_ins_datalist"
@@ -1279,14 +2140,120 @@ Partial Class Form1
         Me.eme_soc_ins_datalist.Size = New System.Drawing.Size(957, 130)
         Me.eme_soc_ins_datalist.TabIndex = 1
         '
+        'emesocins_fsno_colum
+        '
+        Me.emesocins_fsno_colum.DataSource = Me.FamstrutblBindingSource
+        Me.emesocins_fsno_colum.DataPropertyName = "soc_ins_fs_no"
+        Me.emesocins_fsno_colum.DisplayMember = "fam_name"
+        Me.emesocins_fsno_colum.HeaderText = "対象者"
+        Me.emesocins_fsno_colum.Name = "emesocins_fsno_colum"
+        Me.emesocins_fsno_colum.ValueMember = "fam_name"
+        Me.emesocins_fsno_colum.Width = 90
+        '
+        'emesocins_socinsval_colum
+        '
+        Me.emesocins_socinsval_colum.DataPropertyName = "soc_ins_val"
+        Me.emesocins_socinsval_colum.HeaderText = "社会保険料"
+        Me.emesocins_socinsval_colum.Name = "emesocins_socinsval_colum"
+        Me.emesocins_socinsval_colum.Width = 78
+        '
+        'emesocins_growthrate_colum
+        '
+        Me.emesocins_growthrate_colum.DataPropertyName = "growth_rate"
+        Me.emesocins_growthrate_colum.HeaderText = "上昇率"
+        Me.emesocins_growthrate_colum.Name = "emesocins_growthrate_colum"
+        Me.emesocins_growthrate_colum.Width = 60
+        '
+        'emesocins_startage_colum
+        '
+        Me.emesocins_startage_colum.DataPropertyName = "start_age"
+        Me.emesocins_startage_colum.HeaderText = "開始年齢"
+        Me.emesocins_startage_colum.Name = "emesocins_startage_colum"
+        Me.emesocins_startage_colum.Width = 66
+        '
+        'emesocins_endage_colum
+        '
+        Me.emesocins_endage_colum.DataPropertyName = "end_age"
+        Me.emesocins_endage_colum.HeaderText = "終了年齢"
+        Me.emesocins_endage_colum.Name = "emesocins_endage_colum"
+        Me.emesocins_endage_colum.Width = 66
+        '
+        'emesocins_selshouldselmno_colum
+        '
+        Me.emesocins_selshouldselmno_colum.DataSource = Me.IfselmstBindingSource
+        Me.emesocins_selshouldselmno_colum.DataPropertyName = "sel_should_sel_mno"
+        Me.emesocins_selshouldselmno_colum.DisplayMember = "if_sel_name"
+        Me.emesocins_selshouldselmno_colum.HeaderText = "本人万が一"
+        Me.emesocins_selshouldselmno_colum.Name = "emesocins_selshouldselmno_colum"
+        Me.emesocins_selshouldselmno_colum.ValueMember = "if_sel_name"
+        Me.emesocins_selshouldselmno_colum.Width = 78
+        '
+        'emesocins_sposhouldselmno_colum
+        '
+        Me.emesocins_sposhouldselmno_colum.DataSource = Me.IfselmstBindingSource
+        Me.emesocins_sposhouldselmno_colum.DataPropertyName = "spo_should_sel_mno"
+        Me.emesocins_sposhouldselmno_colum.DisplayMember = "if_sel_name"
+        Me.emesocins_sposhouldselmno_colum.HeaderText = "配偶者万が一"
+        Me.emesocins_sposhouldselmno_colum.Name = "emesocins_sposhouldselmno_colum"
+        Me.emesocins_sposhouldselmno_colum.ValueMember = "if_sel_name"
+        Me.emesocins_sposhouldselmno_colum.Width = 90
+        '
+        'emesocins_selincapselmno_colum
+        '
+        Me.emesocins_selincapselmno_colum.DataSource = Me.IfselmstBindingSource
+        Me.emesocins_selincapselmno_colum.DataPropertyName = "sel_incap_sel_mno"
+        Me.emesocins_selincapselmno_colum.DisplayMember = "if_sel_name"
+        Me.emesocins_selincapselmno_colum.HeaderText = "本人就労不能"
+        Me.emesocins_selincapselmno_colum.Name = "emesocins_selincapselmno_colum"
+        Me.emesocins_selincapselmno_colum.ValueMember = "if_sel_name"
+        Me.emesocins_selincapselmno_colum.Width = 90
+        '
+        'emesocins_spoincapselmno_colum
+        '
+        Me.emesocins_spoincapselmno_colum.DataSource = Me.IfselmstBindingSource
+        Me.emesocins_spoincapselmno_colum.DataPropertyName = "spo_incap_sel_mno"
+        Me.emesocins_spoincapselmno_colum.DisplayMember = "if_sel_name"
+        Me.emesocins_spoincapselmno_colum.HeaderText = "配偶者就労不能"
+        Me.emesocins_spoincapselmno_colum.Name = "emesocins_spoincapselmno_colum"
+        Me.emesocins_spoincapselmno_colum.ValueMember = "if_sel_name"
+        Me.emesocins_spoincapselmno_colum.Width = 102
+        '
+        'emesocins_family_no_colum
+        '
+        Me.emesocins_family_no_colum.DataPropertyName = "family_no"
+        Me.emesocins_family_no_colum.HeaderText = "family_no"
+        Me.emesocins_family_no_colum.Name = "emesocins_family_no_colum"
+        Me.emesocins_family_no_colum.Visible = False
+        '
+        'emesocins_fami_pat_no_colum
+        '
+        Me.emesocins_fami_pat_no_colum.DataPropertyName = "fami_pat_no"
+        Me.emesocins_fami_pat_no_colum.HeaderText = "fami_pat_no"
+        Me.emesocins_fami_pat_no_colum.Name = "emesocins_fami_pat_no_colum"
+        Me.emesocins_fami_pat_no_colum.Visible = False
+        '
+        'IdDataGridViewTextBoxColumn47
+        '
+        Me.IdDataGridViewTextBoxColumn47.DataPropertyName = "id"
+        Me.IdDataGridViewTextBoxColumn47.HeaderText = "id"
+        Me.IdDataGridViewTextBoxColumn47.Name = "IdDataGridViewTextBoxColumn47"
+        Me.IdDataGridViewTextBoxColumn47.Visible = False
+        '
+        'SocinsnoDataGridViewTextBoxColumn1
+        '
+        Me.SocinsnoDataGridViewTextBoxColumn1.DataPropertyName = "soc_ins_no"
+        Me.SocinsnoDataGridViewTextBoxColumn1.HeaderText = "soc_ins_no"
+        Me.SocinsnoDataGridViewTextBoxColumn1.Name = "SocinsnoDataGridViewTextBoxColumn1"
+        Me.SocinsnoDataGridViewTextBoxColumn1.Visible = False
+        '
         'eme_soc_ins_all_panel
         '
         Me.eme_soc_ins_all_panel.Controls.Add(Me.eme_soc_ins_allyear_label)
         Me.eme_soc_ins_all_panel.Controls.Add(Me.eme_soc_ins_allyear)
         Me.eme_soc_ins_all_panel.Controls.Add(Me.eme_soc_ins_allyear_yen_label)
-        Me.eme_soc_ins_all_panel.Controls.Add(Me.eme_soc_incs_yearall_yen_label)
         Me.eme_soc_ins_all_panel.Controls.Add(Me.eme_soc_ins_yearall_label)
         Me.eme_soc_ins_all_panel.Controls.Add(Me.eme_soc_ins_yearall)
+        Me.eme_soc_ins_all_panel.Controls.Add(Me.eme_soc_incs_yearall_yen_label)
         Me.eme_soc_ins_all_panel.Location = New System.Drawing.Point(6, 172)
         Me.eme_soc_ins_all_panel.Name = "eme_soc_ins_all_panel"
         Me.eme_soc_ins_all_panel.Size = New System.Drawing.Size(366, 29)
@@ -1319,32 +2286,32 @@ Partial Class Form1
         Me.eme_soc_ins_allyear_yen_label.TabIndex = 2
         Me.eme_soc_ins_allyear_yen_label.Text = "万円"
         '
-        'eme_soc_incs_yearall_yen_label
-        '
-        Me.eme_soc_incs_yearall_yen_label.AutoSize = True
-        Me.eme_soc_incs_yearall_yen_label.Location = New System.Drawing.Point(183, 7)
-        Me.eme_soc_incs_yearall_yen_label.Name = "eme_soc_incs_yearall_yen_label"
-        Me.eme_soc_incs_yearall_yen_label.Size = New System.Drawing.Size(26, 12)
-        Me.eme_soc_incs_yearall_yen_label.TabIndex = 3
-        Me.eme_soc_incs_yearall_yen_label.Text = "万円"
-        '
         'eme_soc_ins_yearall_label
         '
         Me.eme_soc_ins_yearall_label.AutoSize = True
-        Me.eme_soc_ins_yearall_label.Location = New System.Drawing.Point(215, 7)
+        Me.eme_soc_ins_yearall_label.Location = New System.Drawing.Point(183, 7)
         Me.eme_soc_ins_yearall_label.Name = "eme_soc_ins_yearall_label"
         Me.eme_soc_ins_yearall_label.Size = New System.Drawing.Size(50, 12)
-        Me.eme_soc_ins_yearall_label.TabIndex = 4
+        Me.eme_soc_ins_yearall_label.TabIndex = 3
         Me.eme_soc_ins_yearall_label.Text = "合計金額"
         '
         'eme_soc_ins_yearall
         '
         Me.eme_soc_ins_yearall.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Fampattblf1BindingSource, "eme_soc_ins_yearall", True))
-        Me.eme_soc_ins_yearall.Location = New System.Drawing.Point(267, 3)
+        Me.eme_soc_ins_yearall.Location = New System.Drawing.Point(235, 3)
         Me.eme_soc_ins_yearall.Name = "eme_soc_ins_yearall"
         Me.eme_soc_ins_yearall.ReadOnly = True
         Me.eme_soc_ins_yearall.Size = New System.Drawing.Size(90, 19)
-        Me.eme_soc_ins_yearall.TabIndex = 5
+        Me.eme_soc_ins_yearall.TabIndex = 4
+        '
+        'eme_soc_incs_yearall_yen_label
+        '
+        Me.eme_soc_incs_yearall_yen_label.AutoSize = True
+        Me.eme_soc_incs_yearall_yen_label.Location = New System.Drawing.Point(331, 7)
+        Me.eme_soc_incs_yearall_yen_label.Name = "eme_soc_incs_yearall_yen_label"
+        Me.eme_soc_incs_yearall_yen_label.Size = New System.Drawing.Size(26, 12)
+        Me.eme_soc_incs_yearall_yen_label.TabIndex = 5
+        Me.eme_soc_incs_yearall_yen_label.Text = "万円"
         '
         'eme_tax_panel
         '
@@ -1381,12 +2348,119 @@ Partial Class Form1
         '
         Me.eme_tax_datalist.AllowUserToResizeRows = False
         Me.eme_tax_datalist.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.eme_tax_datalist.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.emetax_fsno_colum, Me.emetax_taxval_colum, Me.emetax_growthrate_colum, Me.emetax_startage_colum, Me.emetax_endage_colum, Me.emetax_selshouldselmno_colum, Me.emetax_sposhouldselmno_colum, Me.emetax_selincapselmno_colum, Me.emetax_spoincapselmno_colum, Me.emetax_family_no_colum, Me.emetax_fami_pat_no_colum, Me.IdDataGridViewTextBoxColumn48, Me.TaxnoDataGridViewTextBoxColumn1})
         Me.eme_tax_datalist.DataSource = Me.EmetaxtblBindingSource
         Me.eme_tax_datalist.Location = New System.Drawing.Point(6, 38)
         Me.eme_tax_datalist.Name = "eme_tax_datalist"
         Me.eme_tax_datalist.RowTemplate.Height = 21
         Me.eme_tax_datalist.Size = New System.Drawing.Size(957, 130)
         Me.eme_tax_datalist.TabIndex = 1
+        '
+        'emetax_fsno_colum
+        '
+        Me.emetax_fsno_colum.DataSource = Me.FamstrutblBindingSource
+        Me.emetax_fsno_colum.DataPropertyName = "tax_fs_no"
+        Me.emetax_fsno_colum.DisplayMember = "fam_name"
+        Me.emetax_fsno_colum.HeaderText = "対象者"
+        Me.emetax_fsno_colum.Name = "emetax_fsno_colum"
+        Me.emetax_fsno_colum.ValueMember = "fam_name"
+        Me.emetax_fsno_colum.Width = 90
+        '
+        'emetax_taxval_colum
+        '
+        Me.emetax_taxval_colum.DataPropertyName = "tax_val"
+        Me.emetax_taxval_colum.HeaderText = "税金"
+        Me.emetax_taxval_colum.Name = "emetax_taxval_colum"
+        Me.emetax_taxval_colum.Width = 60
+        '
+        'emetax_growthrate_colum
+        '
+        Me.emetax_growthrate_colum.DataPropertyName = "growth_rate"
+        Me.emetax_growthrate_colum.HeaderText = "上昇率"
+        Me.emetax_growthrate_colum.Name = "emetax_growthrate_colum"
+        Me.emetax_growthrate_colum.Width = 60
+        '
+        'emetax_startage_colum
+        '
+        Me.emetax_startage_colum.DataPropertyName = "start_age"
+        Me.emetax_startage_colum.HeaderText = "開始年齢"
+        Me.emetax_startage_colum.Name = "emetax_startage_colum"
+        Me.emetax_startage_colum.Width = 66
+        '
+        'emetax_endage_colum
+        '
+        Me.emetax_endage_colum.DataPropertyName = "end_age"
+        Me.emetax_endage_colum.HeaderText = "終了年齢"
+        Me.emetax_endage_colum.Name = "emetax_endage_colum"
+        Me.emetax_endage_colum.Width = 66
+        '
+        'emetax_selshouldselmno_colum
+        '
+        Me.emetax_selshouldselmno_colum.DataSource = Me.IfselmstBindingSource
+        Me.emetax_selshouldselmno_colum.DataPropertyName = "sel_should_sel_mno"
+        Me.emetax_selshouldselmno_colum.DisplayMember = "if_sel_name"
+        Me.emetax_selshouldselmno_colum.HeaderText = "本人万が一"
+        Me.emetax_selshouldselmno_colum.Name = "emetax_selshouldselmno_colum"
+        Me.emetax_selshouldselmno_colum.ValueMember = "if_sel_name"
+        Me.emetax_selshouldselmno_colum.Width = 78
+        '
+        'emetax_sposhouldselmno_colum
+        '
+        Me.emetax_sposhouldselmno_colum.DataSource = Me.IfselmstBindingSource
+        Me.emetax_sposhouldselmno_colum.DataPropertyName = "spo_should_sel_mno"
+        Me.emetax_sposhouldselmno_colum.DisplayMember = "if_sel_name"
+        Me.emetax_sposhouldselmno_colum.HeaderText = "配偶者万が一"
+        Me.emetax_sposhouldselmno_colum.Name = "emetax_sposhouldselmno_colum"
+        Me.emetax_sposhouldselmno_colum.ValueMember = "if_sel_name"
+        Me.emetax_sposhouldselmno_colum.Width = 90
+        '
+        'emetax_selincapselmno_colum
+        '
+        Me.emetax_selincapselmno_colum.DataSource = Me.IfselmstBindingSource
+        Me.emetax_selincapselmno_colum.DataPropertyName = "sel_incap_sel_mno"
+        Me.emetax_selincapselmno_colum.DisplayMember = "if_sel_name"
+        Me.emetax_selincapselmno_colum.HeaderText = "本人就労不能"
+        Me.emetax_selincapselmno_colum.Name = "emetax_selincapselmno_colum"
+        Me.emetax_selincapselmno_colum.ValueMember = "if_sel_name"
+        Me.emetax_selincapselmno_colum.Width = 90
+        '
+        'emetax_spoincapselmno_colum
+        '
+        Me.emetax_spoincapselmno_colum.DataSource = Me.IfselmstBindingSource
+        Me.emetax_spoincapselmno_colum.DataPropertyName = "spo_incap_sel_mno"
+        Me.emetax_spoincapselmno_colum.DisplayMember = "if_sel_name"
+        Me.emetax_spoincapselmno_colum.HeaderText = "配偶者就労不能"
+        Me.emetax_spoincapselmno_colum.Name = "emetax_spoincapselmno_colum"
+        Me.emetax_spoincapselmno_colum.ValueMember = "if_sel_name"
+        Me.emetax_spoincapselmno_colum.Width = 102
+        '
+        'emetax_family_no_colum
+        '
+        Me.emetax_family_no_colum.DataPropertyName = "family_no"
+        Me.emetax_family_no_colum.HeaderText = "family_no"
+        Me.emetax_family_no_colum.Name = "emetax_family_no_colum"
+        Me.emetax_family_no_colum.Visible = False
+        '
+        'emetax_fami_pat_no_colum
+        '
+        Me.emetax_fami_pat_no_colum.DataPropertyName = "fami_pat_no"
+        Me.emetax_fami_pat_no_colum.HeaderText = "fami_pat_no"
+        Me.emetax_fami_pat_no_colum.Name = "emetax_fami_pat_no_colum"
+        Me.emetax_fami_pat_no_colum.Visible = False
+        '
+        'IdDataGridViewTextBoxColumn48
+        '
+        Me.IdDataGridViewTextBoxColumn48.DataPropertyName = "id"
+        Me.IdDataGridViewTextBoxColumn48.HeaderText = "id"
+        Me.IdDataGridViewTextBoxColumn48.Name = "IdDataGridViewTextBoxColumn48"
+        Me.IdDataGridViewTextBoxColumn48.Visible = False
+        '
+        'TaxnoDataGridViewTextBoxColumn1
+        '
+        Me.TaxnoDataGridViewTextBoxColumn1.DataPropertyName = "tax_no"
+        Me.TaxnoDataGridViewTextBoxColumn1.HeaderText = "tax_no"
+        Me.TaxnoDataGridViewTextBoxColumn1.Name = "TaxnoDataGridViewTextBoxColumn1"
+        Me.TaxnoDataGridViewTextBoxColumn1.Visible = False
         '
         'eme_tax_all_panel
         '
@@ -1591,13 +2665,44 @@ Partial Class Form1
         '
         Me.financal_asset_datalist.AllowUserToResizeRows = False
         Me.financal_asset_datalist.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.financal_asset_datalist.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.asset_rate_colum, Me.asset_maturity_colum, Me.asset_deposit_amount_colum, Me.asset_balance_colum, Me.asset_cf_assign_clum, Me.IdDataGridViewTextBoxColumn2, Me.finasset_family_no_colum, Me.finasset_fami_pat_no_colum, Me.FinassetnoDataGridViewTextBoxColumn})
+        Me.financal_asset_datalist.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.asset_mno_colum, Me.asset_product_name_colum, Me.asset_nominee_colum, Me.asset_buy_year_colum, Me.asset_rate_colum, Me.asset_maturity_colum, Me.asset_deposit_amount_colum, Me.asset_balance_colum, Me.asset_cf_assign_clum, Me.IdDataGridViewTextBoxColumn2, Me.finasset_family_no_colum, Me.finasset_fami_pat_no_colum, Me.FinassetnoDataGridViewTextBoxColumn})
         Me.financal_asset_datalist.DataSource = Me.FinassettblBindingSource
         Me.financal_asset_datalist.Location = New System.Drawing.Point(6, 38)
         Me.financal_asset_datalist.Name = "financal_asset_datalist"
         Me.financal_asset_datalist.RowTemplate.Height = 21
         Me.financal_asset_datalist.Size = New System.Drawing.Size(951, 130)
         Me.financal_asset_datalist.TabIndex = 1
+        '
+        'asset_mno_colum
+        '
+        Me.asset_mno_colum.DataSource = Me.AssetmstBindingSource
+        Me.asset_mno_colum.DataPropertyName = "asset_mno"
+        Me.asset_mno_colum.DisplayMember = "asset_name"
+        Me.asset_mno_colum.HeaderText = "種類"
+        Me.asset_mno_colum.Name = "asset_mno_colum"
+        Me.asset_mno_colum.ValueMember = "asset_name"
+        Me.asset_mno_colum.Width = 60
+        '
+        'asset_product_name_colum
+        '
+        Me.asset_product_name_colum.DataPropertyName = "product_name"
+        Me.asset_product_name_colum.HeaderText = "商品名"
+        Me.asset_product_name_colum.Name = "asset_product_name_colum"
+        Me.asset_product_name_colum.Width = 60
+        '
+        'asset_nominee_colum
+        '
+        Me.asset_nominee_colum.DataPropertyName = "nominee"
+        Me.asset_nominee_colum.HeaderText = "名義人"
+        Me.asset_nominee_colum.Name = "asset_nominee_colum"
+        Me.asset_nominee_colum.Width = 60
+        '
+        'asset_buy_year_colum
+        '
+        Me.asset_buy_year_colum.DataPropertyName = "buy_year"
+        Me.asset_buy_year_colum.HeaderText = "購入年"
+        Me.asset_buy_year_colum.Name = "asset_buy_year_colum"
+        Me.asset_buy_year_colum.Width = 60
         '
         'asset_rate_colum
         '
@@ -1632,10 +2737,10 @@ Partial Class Form1
         Me.asset_cf_assign_clum.DataSource = Me.MovenummstBindingSource
         Me.asset_cf_assign_clum.DataPropertyName = "cf_assign_no"
         Me.asset_cf_assign_clum.DisplayMember = "move_num"
-        Me.asset_cf_assign_clum.HeaderText = "CF割当"
+        Me.asset_cf_assign_clum.HeaderText = "資金移動"
         Me.asset_cf_assign_clum.Name = "asset_cf_assign_clum"
         Me.asset_cf_assign_clum.ValueMember = "move_num"
-        Me.asset_cf_assign_clum.Width = 60
+        Me.asset_cf_assign_clum.Width = 66
         '
         'IdDataGridViewTextBoxColumn2
         '
@@ -1667,40 +2772,40 @@ Partial Class Form1
         '
         'financal_asset_all_panel
         '
-        Me.financal_asset_all_panel.Controls.Add(Me.man_label1)
         Me.financal_asset_all_panel.Controls.Add(Me.financal_asset_all_label)
         Me.financal_asset_all_panel.Controls.Add(Me.financal_asset_all)
+        Me.financal_asset_all_panel.Controls.Add(Me.man_label1)
         Me.financal_asset_all_panel.Location = New System.Drawing.Point(6, 172)
         Me.financal_asset_all_panel.Name = "financal_asset_all_panel"
         Me.financal_asset_all_panel.Size = New System.Drawing.Size(210, 29)
         Me.financal_asset_all_panel.TabIndex = 2
         '
-        'man_label1
-        '
-        Me.man_label1.AutoSize = True
-        Me.man_label1.Location = New System.Drawing.Point(3, 7)
-        Me.man_label1.Name = "man_label1"
-        Me.man_label1.Size = New System.Drawing.Size(26, 12)
-        Me.man_label1.TabIndex = 0
-        Me.man_label1.Text = "万円"
-        '
         'financal_asset_all_label
         '
         Me.financal_asset_all_label.AutoSize = True
-        Me.financal_asset_all_label.Location = New System.Drawing.Point(35, 7)
+        Me.financal_asset_all_label.Location = New System.Drawing.Point(3, 7)
         Me.financal_asset_all_label.Name = "financal_asset_all_label"
         Me.financal_asset_all_label.Size = New System.Drawing.Size(74, 12)
-        Me.financal_asset_all_label.TabIndex = 1
+        Me.financal_asset_all_label.TabIndex = 0
         Me.financal_asset_all_label.Text = "金融資産合計"
         '
         'financal_asset_all
         '
         Me.financal_asset_all.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Fampattblf1BindingSource, "fin_all", True))
-        Me.financal_asset_all.Location = New System.Drawing.Point(111, 3)
+        Me.financal_asset_all.Location = New System.Drawing.Point(79, 3)
         Me.financal_asset_all.Name = "financal_asset_all"
         Me.financal_asset_all.ReadOnly = True
         Me.financal_asset_all.Size = New System.Drawing.Size(90, 19)
-        Me.financal_asset_all.TabIndex = 2
+        Me.financal_asset_all.TabIndex = 1
+        '
+        'man_label1
+        '
+        Me.man_label1.AutoSize = True
+        Me.man_label1.Location = New System.Drawing.Point(175, 7)
+        Me.man_label1.Name = "man_label1"
+        Me.man_label1.Size = New System.Drawing.Size(26, 12)
+        Me.man_label1.TabIndex = 2
+        Me.man_label1.Text = "万円"
         '
         'real_estete_panel
         '
@@ -1780,7 +2885,7 @@ Partial Class Form1
         '
         Me.real_estate_datalist.AllowUserToResizeRows = False
         Me.real_estate_datalist.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.real_estate_datalist.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.real_estate_colum, Me.real_estate_house_inv_colum, Me.real_estate_nominee_colum, Me.real_estate_get_case_colum, Me.real_estate_land_address_colum, Me.real_estate_land_area_colum, Me.real_estate_get_year_colum, Me.real_estate_structure_colum, Me.real_estate_land_get_price_colum, Me.real_estate_lane_current_val_colum, Me.real_estate_land_tax_ass_colum, Me.real_estate_land_kotei_val_colum, Me.real_estate_build_get_price_colum, Me.real_estate_build_current_val_colum, Me.real_estate_build_souzoku_val_colum, Me.real_estate_build_kotei_val_colum, Me.IdDataGridViewTextBoxColumn3, Me.realestate_family_no_colum, Me.realestate_fami_pat_no_colum, Me.RealestatenoDataGridViewTextBoxColumn})
+        Me.real_estate_datalist.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.real_estate_colum, Me.real_estate_house_inv_colum, Me.real_estate_nominee_colum, Me.real_estate_get_case_colum, Me.real_estate_land_address_colum, Me.real_estate_land_area_colum, Me.real_estate_get_year_colum, Me.real_estate_structure_colum, Me.real_estate_land_get_price_colum, Me.real_estate_lane_current_val_colum, Me.real_estate_land_tax_ass_colum, Me.real_estate_land_kotei_val_colum, Me.real_estate_build_get_price_colum, Me.real_estate_build_current_val_colum, Me.real_estate_build_souzoku_val_colum, Me.real_estate_build_kotei_val_colum, Me.IdDataGridViewTextBoxColumn3, Me.realestate_family_no_colum, Me.realestate_fami_pat_no_colum, Me.RealestatenoDataGridViewTextBoxColumn, Me.EramnoDataGridViewTextBoxColumn})
         Me.real_estate_datalist.DataSource = Me.RealestatetblBindingSource
         Me.real_estate_datalist.Location = New System.Drawing.Point(6, 78)
         Me.real_estate_datalist.Name = "real_estate_datalist"
@@ -1791,24 +2896,24 @@ Partial Class Form1
         'real_estate_colum
         '
         Me.real_estate_colum.DataPropertyName = "real_estate_name"
-        Me.real_estate_colum.HeaderText = "物件名"
+        Me.real_estate_colum.HeaderText = "不動産名"
         Me.real_estate_colum.Name = "real_estate_colum"
-        Me.real_estate_colum.Width = 60
+        Me.real_estate_colum.Width = 66
         '
         'real_estate_house_inv_colum
         '
         Me.real_estate_house_inv_colum.DataSource = Me.HouseinvmstBindingSource
         Me.real_estate_house_inv_colum.DataPropertyName = "house_inv_mno"
         Me.real_estate_house_inv_colum.DisplayMember = "house_inv"
-        Me.real_estate_house_inv_colum.HeaderText = "区分"
+        Me.real_estate_house_inv_colum.HeaderText = "居住・投資"
         Me.real_estate_house_inv_colum.Name = "real_estate_house_inv_colum"
         Me.real_estate_house_inv_colum.ValueMember = "house_inv"
-        Me.real_estate_house_inv_colum.Width = 60
+        Me.real_estate_house_inv_colum.Width = 78
         '
         'real_estate_nominee_colum
         '
         Me.real_estate_nominee_colum.DataPropertyName = "nominee"
-        Me.real_estate_nominee_colum.HeaderText = "名義"
+        Me.real_estate_nominee_colum.HeaderText = "名義人"
         Me.real_estate_nominee_colum.Name = "real_estate_nominee_colum"
         Me.real_estate_nominee_colum.Width = 60
         '
@@ -1931,6 +3036,13 @@ Partial Class Form1
         Me.RealestatenoDataGridViewTextBoxColumn.Name = "RealestatenoDataGridViewTextBoxColumn"
         Me.RealestatenoDataGridViewTextBoxColumn.Width = 60
         '
+        'EramnoDataGridViewTextBoxColumn
+        '
+        Me.EramnoDataGridViewTextBoxColumn.DataPropertyName = "era_mno"
+        Me.EramnoDataGridViewTextBoxColumn.HeaderText = "元号"
+        Me.EramnoDataGridViewTextBoxColumn.Name = "EramnoDataGridViewTextBoxColumn"
+        Me.EramnoDataGridViewTextBoxColumn.Visible = False
+        '
         'real_estete_end_panel
         '
         Me.real_estete_end_panel.Location = New System.Drawing.Point(3, 460)
@@ -1949,6 +3061,7 @@ Partial Class Form1
         'loan_group
         '
         Me.loan_group.Controls.Add(Me.loan_chk)
+        Me.loan_group.Controls.Add(Me.loan_allyear_label)
         Me.loan_group.Controls.Add(Me.loan_allyear_text)
         Me.loan_group.Controls.Add(Me.loan_datalist)
         Me.loan_group.Location = New System.Drawing.Point(3, 3)
@@ -1969,47 +3082,122 @@ Partial Class Form1
         Me.loan_chk.Text = "該当なし"
         Me.loan_chk.UseVisualStyleBackColor = True
         '
+        'loan_allyear_label
+        '
+        Me.loan_allyear_label.AutoSize = True
+        Me.loan_allyear_label.Location = New System.Drawing.Point(77, 22)
+        Me.loan_allyear_label.Name = "loan_allyear_label"
+        Me.loan_allyear_label.Size = New System.Drawing.Size(50, 12)
+        Me.loan_allyear_label.TabIndex = 1
+        Me.loan_allyear_label.Text = "年間合計"
+        '
         'loan_allyear_text
         '
         Me.loan_allyear_text.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Fampattblf1BindingSource, "loan_all", True))
-        Me.loan_allyear_text.Location = New System.Drawing.Point(77, 18)
+        Me.loan_allyear_text.Location = New System.Drawing.Point(129, 18)
         Me.loan_allyear_text.Name = "loan_allyear_text"
         Me.loan_allyear_text.ReadOnly = True
         Me.loan_allyear_text.Size = New System.Drawing.Size(90, 19)
-        Me.loan_allyear_text.TabIndex = 1
+        Me.loan_allyear_text.TabIndex = 2
         '
         'loan_datalist
         '
         Me.loan_datalist.AllowUserToResizeRows = False
         Me.loan_datalist.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.loan_datalist.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.IdDataGridViewTextBoxColumn11, Me.FamilynoDataGridViewTextBoxColumn12, Me.FamipatnoDataGridViewTextBoxColumn11, Me.LoannoDataGridViewTextBoxColumn})
+        Me.loan_datalist.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.loan_mno_colum, Me.loan_nominee_colum, Me.loan_originalloan_colum, Me.loan_lender_colum, Me.loan_repaymentmno_colum, Me.loan_borrowrate_colum, Me.loan_repaystart_colum, Me.loan_repayend_colum, Me.loan_annualpay_colum, Me.IdDataGridViewTextBoxColumn44, Me.loan_family_no_colum, Me.loan_fami_pat_no_colum, Me.LoannoDataGridViewTextBoxColumn})
         Me.loan_datalist.DataSource = Me.LoantblBindingSource
         Me.loan_datalist.Location = New System.Drawing.Point(6, 41)
         Me.loan_datalist.Name = "loan_datalist"
         Me.loan_datalist.RowTemplate.Height = 21
         Me.loan_datalist.Size = New System.Drawing.Size(951, 130)
-        Me.loan_datalist.TabIndex = 2
+        Me.loan_datalist.TabIndex = 3
         '
-        'IdDataGridViewTextBoxColumn11
+        'loan_mno_colum
         '
-        Me.IdDataGridViewTextBoxColumn11.DataPropertyName = "id"
-        Me.IdDataGridViewTextBoxColumn11.HeaderText = "id"
-        Me.IdDataGridViewTextBoxColumn11.Name = "IdDataGridViewTextBoxColumn11"
-        Me.IdDataGridViewTextBoxColumn11.Visible = False
+        Me.loan_mno_colum.DataPropertyName = "loan_mno"
+        Me.loan_mno_colum.HeaderText = "ローン種類"
+        Me.loan_mno_colum.Name = "loan_mno_colum"
+        Me.loan_mno_colum.Width = 78
         '
-        'FamilynoDataGridViewTextBoxColumn12
+        'loan_nominee_colum
         '
-        Me.FamilynoDataGridViewTextBoxColumn12.DataPropertyName = "family_no"
-        Me.FamilynoDataGridViewTextBoxColumn12.HeaderText = "family_no"
-        Me.FamilynoDataGridViewTextBoxColumn12.Name = "FamilynoDataGridViewTextBoxColumn12"
-        Me.FamilynoDataGridViewTextBoxColumn12.Visible = False
+        Me.loan_nominee_colum.DataPropertyName = "nominee"
+        Me.loan_nominee_colum.HeaderText = "名義人"
+        Me.loan_nominee_colum.Name = "loan_nominee_colum"
+        Me.loan_nominee_colum.Width = 60
         '
-        'FamipatnoDataGridViewTextBoxColumn11
+        'loan_originalloan_colum
         '
-        Me.FamipatnoDataGridViewTextBoxColumn11.DataPropertyName = "fami_pat_no"
-        Me.FamipatnoDataGridViewTextBoxColumn11.HeaderText = "fami_pat_no"
-        Me.FamipatnoDataGridViewTextBoxColumn11.Name = "FamipatnoDataGridViewTextBoxColumn11"
-        Me.FamipatnoDataGridViewTextBoxColumn11.Visible = False
+        Me.loan_originalloan_colum.DataPropertyName = "original_loan"
+        Me.loan_originalloan_colum.HeaderText = "当初借入額"
+        Me.loan_originalloan_colum.Name = "loan_originalloan_colum"
+        Me.loan_originalloan_colum.Width = 78
+        '
+        'loan_lender_colum
+        '
+        Me.loan_lender_colum.DataPropertyName = "lender"
+        Me.loan_lender_colum.HeaderText = "借入先"
+        Me.loan_lender_colum.Name = "loan_lender_colum"
+        Me.loan_lender_colum.Width = 60
+        '
+        'loan_repaymentmno_colum
+        '
+        Me.loan_repaymentmno_colum.DataSource = Me.RepaymentmstBindingSource
+        Me.loan_repaymentmno_colum.DataPropertyName = "repayment_mno"
+        Me.loan_repaymentmno_colum.DisplayMember = "repayment"
+        Me.loan_repaymentmno_colum.HeaderText = "返済方法"
+        Me.loan_repaymentmno_colum.Name = "loan_repaymentmno_colum"
+        Me.loan_repaymentmno_colum.ValueMember = "repayment"
+        Me.loan_repaymentmno_colum.Width = 66
+        '
+        'loan_borrowrate_colum
+        '
+        Me.loan_borrowrate_colum.DataPropertyName = "borrow_rate"
+        Me.loan_borrowrate_colum.HeaderText = "借入金利"
+        Me.loan_borrowrate_colum.Name = "loan_borrowrate_colum"
+        Me.loan_borrowrate_colum.Width = 66
+        '
+        'loan_repaystart_colum
+        '
+        Me.loan_repaystart_colum.DataPropertyName = "repay_start"
+        Me.loan_repaystart_colum.HeaderText = "返済開始"
+        Me.loan_repaystart_colum.Name = "loan_repaystart_colum"
+        Me.loan_repaystart_colum.Width = 66
+        '
+        'loan_repayend_colum
+        '
+        Me.loan_repayend_colum.DataPropertyName = "repay_end"
+        Me.loan_repayend_colum.HeaderText = "返済終了"
+        Me.loan_repayend_colum.Name = "loan_repayend_colum"
+        Me.loan_repayend_colum.Width = 66
+        '
+        'loan_annualpay_colum
+        '
+        Me.loan_annualpay_colum.DataPropertyName = "annual_pay"
+        Me.loan_annualpay_colum.HeaderText = "年間返済額"
+        Me.loan_annualpay_colum.Name = "loan_annualpay_colum"
+        Me.loan_annualpay_colum.Width = 78
+        '
+        'IdDataGridViewTextBoxColumn44
+        '
+        Me.IdDataGridViewTextBoxColumn44.DataPropertyName = "id"
+        Me.IdDataGridViewTextBoxColumn44.HeaderText = "id"
+        Me.IdDataGridViewTextBoxColumn44.Name = "IdDataGridViewTextBoxColumn44"
+        Me.IdDataGridViewTextBoxColumn44.Visible = False
+        '
+        'loan_family_no_colum
+        '
+        Me.loan_family_no_colum.DataPropertyName = "family_no"
+        Me.loan_family_no_colum.HeaderText = "family_no"
+        Me.loan_family_no_colum.Name = "loan_family_no_colum"
+        Me.loan_family_no_colum.Visible = False
+        '
+        'loan_fami_pat_no_colum
+        '
+        Me.loan_fami_pat_no_colum.DataPropertyName = "fami_pat_no"
+        Me.loan_fami_pat_no_colum.HeaderText = "fami_pat_no"
+        Me.loan_fami_pat_no_colum.Name = "loan_fami_pat_no_colum"
+        Me.loan_fami_pat_no_colum.Visible = False
         '
         'LoannoDataGridViewTextBoxColumn
         '
@@ -2060,7 +3248,7 @@ Partial Class Form1
         '
         Me.life_ins_datalist.AllowUserToResizeRows = False
         Me.life_ins_datalist.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.life_ins_datalist.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.life_ins_company_colum, Me.life_ins_type_colum, Me.life_ins_cont_colum, Me.life_ins_insure_colum, Me.life_ins_recipi_colum, Me.life_ins_tax_colum, Me.life_ins_cont_year_colum, Me.life_ins_cont_age_colum, Me.life_ins_pay_period_colum, Me.life_ins_security_amount_colum, Me.life_ins_annual_premium_colum, Me.IdDataGridViewTextBoxColumn1, Me.lifeins_family_no_colum, Me.lifeins_fami_pat_no_colum, Me.LifeinsnoDataGridViewTextBoxColumn})
+        Me.life_ins_datalist.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.life_ins_company_colum, Me.life_ins_type_colum, Me.life_ins_cont_colum, Me.life_ins_insure_colum, Me.life_ins_recipi_colum, Me.life_ins_tax_colum, Me.life_ins_cont_year_colum, Me.life_ins_cont_age_colum, Me.life_ins_pay_period_colum, Me.life_ins_security_amount_colum, Me.life_ins_annual_premium_colum, Me.IdDataGridViewTextBoxColumn1, Me.lifeins_family_no_colum1, Me.lifeins_fami_pat_no_colum1, Me.LifeinsnoDataGridViewTextBoxColumn})
         Me.life_ins_datalist.DataSource = Me.LifeinstblBindingSource
         Me.life_ins_datalist.Location = New System.Drawing.Point(6, 38)
         Me.life_ins_datalist.Name = "life_ins_datalist"
@@ -2071,9 +3259,9 @@ Partial Class Form1
         'life_ins_company_colum
         '
         Me.life_ins_company_colum.DataPropertyName = "li_company_mno"
-        Me.life_ins_company_colum.HeaderText = "保険会社"
+        Me.life_ins_company_colum.HeaderText = "保険会社名"
         Me.life_ins_company_colum.Name = "life_ins_company_colum"
-        Me.life_ins_company_colum.Width = 66
+        Me.life_ins_company_colum.Width = 78
         '
         'life_ins_type_colum
         '
@@ -2093,7 +3281,7 @@ Partial Class Form1
         Me.life_ins_cont_colum.HeaderText = "契約者"
         Me.life_ins_cont_colum.Name = "life_ins_cont_colum"
         Me.life_ins_cont_colum.ValueMember = "fam_name"
-        Me.life_ins_cont_colum.Width = 60
+        Me.life_ins_cont_colum.Width = 90
         '
         'life_ins_insure_colum
         '
@@ -2103,7 +3291,7 @@ Partial Class Form1
         Me.life_ins_insure_colum.HeaderText = "被保険者"
         Me.life_ins_insure_colum.Name = "life_ins_insure_colum"
         Me.life_ins_insure_colum.ValueMember = "fam_name"
-        Me.life_ins_insure_colum.Width = 66
+        Me.life_ins_insure_colum.Width = 90
         '
         'life_ins_recipi_colum
         '
@@ -2113,7 +3301,7 @@ Partial Class Form1
         Me.life_ins_recipi_colum.HeaderText = "受取人"
         Me.life_ins_recipi_colum.Name = "life_ins_recipi_colum"
         Me.life_ins_recipi_colum.ValueMember = "fam_name"
-        Me.life_ins_recipi_colum.Width = 60
+        Me.life_ins_recipi_colum.Width = 90
         '
         'life_ins_tax_colum
         '
@@ -2149,9 +3337,9 @@ Partial Class Form1
         'life_ins_security_amount_colum
         '
         Me.life_ins_security_amount_colum.DataPropertyName = "security_amount"
-        Me.life_ins_security_amount_colum.HeaderText = "保障額"
+        Me.life_ins_security_amount_colum.HeaderText = "保険金額"
         Me.life_ins_security_amount_colum.Name = "life_ins_security_amount_colum"
-        Me.life_ins_security_amount_colum.Width = 60
+        Me.life_ins_security_amount_colum.Width = 66
         '
         'life_ins_annual_premium_colum
         '
@@ -2167,19 +3355,19 @@ Partial Class Form1
         Me.IdDataGridViewTextBoxColumn1.Name = "IdDataGridViewTextBoxColumn1"
         Me.IdDataGridViewTextBoxColumn1.Visible = False
         '
-        'lifeins_family_no_colum
+        'lifeins_family_no_colum1
         '
-        Me.lifeins_family_no_colum.DataPropertyName = "family_no"
-        Me.lifeins_family_no_colum.HeaderText = "family_no"
-        Me.lifeins_family_no_colum.Name = "lifeins_family_no_colum"
-        Me.lifeins_family_no_colum.Visible = False
+        Me.lifeins_family_no_colum1.DataPropertyName = "family_no"
+        Me.lifeins_family_no_colum1.HeaderText = "family_no"
+        Me.lifeins_family_no_colum1.Name = "lifeins_family_no_colum1"
+        Me.lifeins_family_no_colum1.Visible = False
         '
-        'lifeins_fami_pat_no_colum
+        'lifeins_fami_pat_no_colum1
         '
-        Me.lifeins_fami_pat_no_colum.DataPropertyName = "fami_pat_no"
-        Me.lifeins_fami_pat_no_colum.HeaderText = "fami_pat_no"
-        Me.lifeins_fami_pat_no_colum.Name = "lifeins_fami_pat_no_colum"
-        Me.lifeins_fami_pat_no_colum.Visible = False
+        Me.lifeins_fami_pat_no_colum1.DataPropertyName = "fami_pat_no"
+        Me.lifeins_fami_pat_no_colum1.HeaderText = "fami_pat_no"
+        Me.lifeins_fami_pat_no_colum1.Name = "lifeins_fami_pat_no_colum1"
+        Me.lifeins_fami_pat_no_colum1.Visible = False
         '
         'LifeinsnoDataGridViewTextBoxColumn
         '
@@ -2297,7 +3485,7 @@ Partial Class Form1
         '
         Me.damage_ins_datalist.AllowUserToResizeRows = False
         Me.damage_ins_datalist.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.damage_ins_datalist.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.damage_ins_company_colum, Me.damage_ins_type_colum, Me.damage_ins_cont_colum, Me.damage_ins_insure_colum, Me.damage_ins_recipi_colum, Me.damage_ins_cont_year_colum, Me.damage_ins_cont_age_colum, Me.damage_ins_pay_period_colum, Me.damage_ins_tax_colum, Me.damage_ins_security_amount_colum, Me.damage_ins_annual_premium_colum, Me.IdDataGridViewTextBoxColumn, Me.damageins_family_no_colum, Me.damageins_fami_pat_no_colum, Me.DamageinsnoDataGridViewTextBoxColumn})
+        Me.damage_ins_datalist.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.damage_ins_company_colum, Me.damage_ins_type_colum, Me.damage_ins_cont_colum, Me.damage_ins_insure_colum, Me.damage_ins_recipi_colum, Me.damage_ins_cont_year_colum, Me.damage_ins_cont_age_colum, Me.damage_ins_pay_period_colum, Me.damage_ins_tax_colum, Me.damage_ins_security_amount_colum, Me.damage_ins_annual_premium_colum, Me.IdDataGridViewTextBoxColumn, Me.damageins_family_no_colum1, Me.damageins_fami_pat_no_colum1, Me.DamageinsnoDataGridViewTextBoxColumn})
         Me.damage_ins_datalist.DataSource = Me.DamageinstblBindingSource
         Me.damage_ins_datalist.Location = New System.Drawing.Point(6, 38)
         Me.damage_ins_datalist.Name = "damage_ins_datalist"
@@ -2308,9 +3496,9 @@ Partial Class Form1
         'damage_ins_company_colum
         '
         Me.damage_ins_company_colum.DataPropertyName = "da_company_mno"
-        Me.damage_ins_company_colum.HeaderText = "保険会社"
+        Me.damage_ins_company_colum.HeaderText = "保険会社名"
         Me.damage_ins_company_colum.Name = "damage_ins_company_colum"
-        Me.damage_ins_company_colum.Width = 66
+        Me.damage_ins_company_colum.Width = 78
         '
         'damage_ins_type_colum
         '
@@ -2330,7 +3518,7 @@ Partial Class Form1
         Me.damage_ins_cont_colum.HeaderText = "契約者"
         Me.damage_ins_cont_colum.Name = "damage_ins_cont_colum"
         Me.damage_ins_cont_colum.ValueMember = "fam_name"
-        Me.damage_ins_cont_colum.Width = 60
+        Me.damage_ins_cont_colum.Width = 90
         '
         'damage_ins_insure_colum
         '
@@ -2340,7 +3528,7 @@ Partial Class Form1
         Me.damage_ins_insure_colum.HeaderText = "被保険者"
         Me.damage_ins_insure_colum.Name = "damage_ins_insure_colum"
         Me.damage_ins_insure_colum.ValueMember = "fam_name"
-        Me.damage_ins_insure_colum.Width = 66
+        Me.damage_ins_insure_colum.Width = 90
         '
         'damage_ins_recipi_colum
         '
@@ -2350,7 +3538,7 @@ Partial Class Form1
         Me.damage_ins_recipi_colum.HeaderText = "受取人"
         Me.damage_ins_recipi_colum.Name = "damage_ins_recipi_colum"
         Me.damage_ins_recipi_colum.ValueMember = "fam_name"
-        Me.damage_ins_recipi_colum.Width = 60
+        Me.damage_ins_recipi_colum.Width = 90
         '
         'damage_ins_cont_year_colum
         '
@@ -2383,9 +3571,9 @@ Partial Class Form1
         'damage_ins_security_amount_colum
         '
         Me.damage_ins_security_amount_colum.DataPropertyName = "security_amount"
-        Me.damage_ins_security_amount_colum.HeaderText = "保障額"
+        Me.damage_ins_security_amount_colum.HeaderText = "保険金額"
         Me.damage_ins_security_amount_colum.Name = "damage_ins_security_amount_colum"
-        Me.damage_ins_security_amount_colum.Width = 60
+        Me.damage_ins_security_amount_colum.Width = 66
         '
         'damage_ins_annual_premium_colum
         '
@@ -2401,19 +3589,19 @@ Partial Class Form1
         Me.IdDataGridViewTextBoxColumn.Name = "IdDataGridViewTextBoxColumn"
         Me.IdDataGridViewTextBoxColumn.Visible = False
         '
-        'damageins_family_no_colum
+        'damageins_family_no_colum1
         '
-        Me.damageins_family_no_colum.DataPropertyName = "family_no"
-        Me.damageins_family_no_colum.HeaderText = "family_no"
-        Me.damageins_family_no_colum.Name = "damageins_family_no_colum"
-        Me.damageins_family_no_colum.Visible = False
+        Me.damageins_family_no_colum1.DataPropertyName = "family_no"
+        Me.damageins_family_no_colum1.HeaderText = "family_no"
+        Me.damageins_family_no_colum1.Name = "damageins_family_no_colum1"
+        Me.damageins_family_no_colum1.Visible = False
         '
-        'damageins_fami_pat_no_colum
+        'damageins_fami_pat_no_colum1
         '
-        Me.damageins_fami_pat_no_colum.DataPropertyName = "fami_pat_no"
-        Me.damageins_fami_pat_no_colum.HeaderText = "fami_pat_no"
-        Me.damageins_fami_pat_no_colum.Name = "damageins_fami_pat_no_colum"
-        Me.damageins_fami_pat_no_colum.Visible = False
+        Me.damageins_fami_pat_no_colum1.DataPropertyName = "fami_pat_no"
+        Me.damageins_fami_pat_no_colum1.HeaderText = "fami_pat_no"
+        Me.damageins_fami_pat_no_colum1.Name = "damageins_fami_pat_no_colum1"
+        Me.damageins_fami_pat_no_colum1.Visible = False
         '
         'DamageinsnoDataGridViewTextBoxColumn
         '
@@ -2576,7 +3764,7 @@ Partial Class Form1
         'last_up_date_text
         '
         Me.last_up_date_text.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Fampattblf1BindingSource, "update_date", True))
-        Me.last_up_date_text.Location = New System.Drawing.Point(94, 52)
+        Me.last_up_date_text.Location = New System.Drawing.Point(94, 66)
         Me.last_up_date_text.Name = "last_up_date_text"
         Me.last_up_date_text.ReadOnly = True
         Me.last_up_date_text.Size = New System.Drawing.Size(80, 19)
@@ -2585,7 +3773,7 @@ Partial Class Form1
         'base_date_text
         '
         Me.base_date_text.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Fampattblf1BindingSource, "base_date", True))
-        Me.base_date_text.Location = New System.Drawing.Point(8, 52)
+        Me.base_date_text.Location = New System.Drawing.Point(8, 66)
         Me.base_date_text.Name = "base_date_text"
         Me.base_date_text.ReadOnly = True
         Me.base_date_text.Size = New System.Drawing.Size(80, 19)
@@ -2594,7 +3782,7 @@ Partial Class Form1
         'closing_month
         '
         Me.closing_month.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Fampattblf1BindingSource, "closing_month", True))
-        Me.closing_month.Location = New System.Drawing.Point(180, 52)
+        Me.closing_month.Location = New System.Drawing.Point(180, 66)
         Me.closing_month.Name = "closing_month"
         Me.closing_month.Size = New System.Drawing.Size(40, 19)
         Me.closing_month.TabIndex = 3
@@ -2602,7 +3790,7 @@ Partial Class Form1
         'lifeplan_income_text
         '
         Me.lifeplan_income_text.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Fampattblf1BindingSource, "all_income", True))
-        Me.lifeplan_income_text.Location = New System.Drawing.Point(226, 52)
+        Me.lifeplan_income_text.Location = New System.Drawing.Point(226, 66)
         Me.lifeplan_income_text.Name = "lifeplan_income_text"
         Me.lifeplan_income_text.ReadOnly = True
         Me.lifeplan_income_text.Size = New System.Drawing.Size(90, 19)
@@ -2611,7 +3799,7 @@ Partial Class Form1
         'lifeplan_pay_text
         '
         Me.lifeplan_pay_text.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Fampattblf1BindingSource, "all_pay", True))
-        Me.lifeplan_pay_text.Location = New System.Drawing.Point(322, 52)
+        Me.lifeplan_pay_text.Location = New System.Drawing.Point(322, 66)
         Me.lifeplan_pay_text.Name = "lifeplan_pay_text"
         Me.lifeplan_pay_text.ReadOnly = True
         Me.lifeplan_pay_text.Size = New System.Drawing.Size(90, 19)
@@ -2705,7 +3893,7 @@ Partial Class Form1
         '
         'sel_fami_pat_no
         '
-        Me.sel_fami_pat_no.Location = New System.Drawing.Point(464, 52)
+        Me.sel_fami_pat_no.Location = New System.Drawing.Point(464, 66)
         Me.sel_fami_pat_no.Name = "sel_fami_pat_no"
         Me.sel_fami_pat_no.Size = New System.Drawing.Size(40, 19)
         Me.sel_fami_pat_no.TabIndex = 15
@@ -2713,7 +3901,7 @@ Partial Class Form1
         '
         'plan_sel_family_no
         '
-        Me.plan_sel_family_no.Location = New System.Drawing.Point(418, 52)
+        Me.plan_sel_family_no.Location = New System.Drawing.Point(418, 66)
         Me.plan_sel_family_no.Name = "plan_sel_family_no"
         Me.plan_sel_family_no.Size = New System.Drawing.Size(40, 19)
         Me.plan_sel_family_no.TabIndex = 16
@@ -2836,6 +4024,51 @@ Partial Class Form1
         Me.pic_fam4.Size = New System.Drawing.Size(16, 16)
         Me.pic_fam4.TabIndex = 30
         Me.pic_fam4.TabStop = False
+        '
+        'base_date_label
+        '
+        Me.base_date_label.AutoSize = True
+        Me.base_date_label.Location = New System.Drawing.Point(8, 52)
+        Me.base_date_label.Name = "base_date_label"
+        Me.base_date_label.Size = New System.Drawing.Size(80, 12)
+        Me.base_date_label.TabIndex = 31
+        Me.base_date_label.Text = "基準日"
+        '
+        'last_up_date_label
+        '
+        Me.last_up_date_label.AutoSize = True
+        Me.last_up_date_label.Location = New System.Drawing.Point(94, 52)
+        Me.last_up_date_label.Name = "last_up_date_label"
+        Me.last_up_date_label.Size = New System.Drawing.Size(80, 12)
+        Me.last_up_date_label.TabIndex = 32
+        Me.last_up_date_label.Text = "最終更新日"
+        '
+        'closing_month_label
+        '
+        Me.closing_month_label.AutoSize = True
+        Me.closing_month_label.Location = New System.Drawing.Point(180, 52)
+        Me.closing_month_label.Name = "closing_month_label"
+        Me.closing_month_label.Size = New System.Drawing.Size(40, 12)
+        Me.closing_month_label.TabIndex = 33
+        Me.closing_month_label.Text = "決算月"
+        '
+        'lifeplan_income_label
+        '
+        Me.lifeplan_income_label.AutoSize = True
+        Me.lifeplan_income_label.Location = New System.Drawing.Point(226, 52)
+        Me.lifeplan_income_label.Name = "lifeplan_income_label"
+        Me.lifeplan_income_label.Size = New System.Drawing.Size(90, 12)
+        Me.lifeplan_income_label.TabIndex = 34
+        Me.lifeplan_income_label.Text = "総収入"
+        '
+        'lifeplan_pay_label
+        '
+        Me.lifeplan_pay_label.AutoSize = True
+        Me.lifeplan_pay_label.Location = New System.Drawing.Point(322, 52)
+        Me.lifeplan_pay_label.Name = "lifeplan_pay_label"
+        Me.lifeplan_pay_label.Size = New System.Drawing.Size(90, 12)
+        Me.lifeplan_pay_label.TabIndex = 35
+        Me.lifeplan_pay_label.Text = "総支出"
         '
         'ファイルToolStripMenuItem
         '
@@ -3429,32 +4662,32 @@ Partial Class Form1
         '
         Me.House_inv_mstTableAdapter.ClearBeforeFill = True
         '
+        'IdDataGridViewTextBoxColumn11
+        '
+        Me.IdDataGridViewTextBoxColumn11.DataPropertyName = "id"
+        Me.IdDataGridViewTextBoxColumn11.HeaderText = "id"
+        Me.IdDataGridViewTextBoxColumn11.Name = "IdDataGridViewTextBoxColumn11"
+        Me.IdDataGridViewTextBoxColumn11.Visible = False
+        '
+        'FamilynoDataGridViewTextBoxColumn12
+        '
+        Me.FamilynoDataGridViewTextBoxColumn12.DataPropertyName = "family_no"
+        Me.FamilynoDataGridViewTextBoxColumn12.HeaderText = "family_no"
+        Me.FamilynoDataGridViewTextBoxColumn12.Name = "FamilynoDataGridViewTextBoxColumn12"
+        Me.FamilynoDataGridViewTextBoxColumn12.Visible = False
+        '
+        'FamipatnoDataGridViewTextBoxColumn11
+        '
+        Me.FamipatnoDataGridViewTextBoxColumn11.DataPropertyName = "fami_pat_no"
+        Me.FamipatnoDataGridViewTextBoxColumn11.HeaderText = "fami_pat_no"
+        Me.FamipatnoDataGridViewTextBoxColumn11.Name = "FamipatnoDataGridViewTextBoxColumn11"
+        Me.FamipatnoDataGridViewTextBoxColumn11.Visible = False
+        '
         'PaymentnoDataGridViewTextBoxColumn
         '
         Me.PaymentnoDataGridViewTextBoxColumn.HeaderText = "PaymentnoDataGridViewTextBoxColumn"
         Me.PaymentnoDataGridViewTextBoxColumn.Name = "PaymentnoDataGridViewTextBoxColumn"
         Me.PaymentnoDataGridViewTextBoxColumn.Width = 110
-        '
-        'IdDataGridViewTextBoxColumn44
-        '
-        Me.IdDataGridViewTextBoxColumn44.DataPropertyName = "id"
-        Me.IdDataGridViewTextBoxColumn44.HeaderText = "id"
-        Me.IdDataGridViewTextBoxColumn44.Name = "IdDataGridViewTextBoxColumn44"
-        Me.IdDataGridViewTextBoxColumn44.Visible = False
-        '
-        'loan_family_no_colum
-        '
-        Me.loan_family_no_colum.DataPropertyName = "family_no"
-        Me.loan_family_no_colum.HeaderText = "family_no"
-        Me.loan_family_no_colum.Name = "loan_family_no_colum"
-        Me.loan_family_no_colum.Visible = False
-        '
-        'loan_fami_pat_no_colum
-        '
-        Me.loan_fami_pat_no_colum.DataPropertyName = "fami_pat_no"
-        Me.loan_fami_pat_no_colum.HeaderText = "fami_pat_no"
-        Me.loan_fami_pat_no_colum.Name = "loan_fami_pat_no_colum"
-        Me.loan_fami_pat_no_colum.Visible = False
         '
         'HousetblBindingSource
         '
@@ -4023,6 +5256,34 @@ Partial Class Form1
         Me.DataGridViewTextBoxColumn2.HeaderText = "DataGridViewTextBoxColumn2"
         Me.DataGridViewTextBoxColumn2.Name = "DataGridViewTextBoxColumn2"
         Me.DataGridViewTextBoxColumn2.Width = 110
+        '
+        'damageins_family_no_colum
+        '
+        Me.damageins_family_no_colum.DataPropertyName = "family_no"
+        Me.damageins_family_no_colum.HeaderText = "family_no"
+        Me.damageins_family_no_colum.Name = "damageins_family_no_colum"
+        Me.damageins_family_no_colum.Visible = False
+        '
+        'damageins_fami_pat_no_colum
+        '
+        Me.damageins_fami_pat_no_colum.DataPropertyName = "fami_pat_no"
+        Me.damageins_fami_pat_no_colum.HeaderText = "fami_pat_no"
+        Me.damageins_fami_pat_no_colum.Name = "damageins_fami_pat_no_colum"
+        Me.damageins_fami_pat_no_colum.Visible = False
+        '
+        'lifeins_family_no_colum
+        '
+        Me.lifeins_family_no_colum.DataPropertyName = "family_no"
+        Me.lifeins_family_no_colum.HeaderText = "family_no"
+        Me.lifeins_family_no_colum.Name = "lifeins_family_no_colum"
+        Me.lifeins_family_no_colum.Visible = False
+        '
+        'lifeins_fami_pat_no_colum
+        '
+        Me.lifeins_fami_pat_no_colum.DataPropertyName = "fami_pat_no"
+        Me.lifeins_fami_pat_no_colum.HeaderText = "fami_pat_no"
+        Me.lifeins_fami_pat_no_colum.Name = "lifeins_fami_pat_no_colum"
+        Me.lifeins_fami_pat_no_colum.Visible = False
         '
         'Increase_budget_ain_tblTableAdapter
         '
@@ -7736,70 +8997,6 @@ Partial Class Form1
         '
         Me.Ano_income_mstTableAdapter.ClearBeforeFill = True
         '
-        'Column73
-        '
-        Me.Column73.HeaderText = "Column73"
-        Me.Column73.Name = "Column73"
-        Me.Column73.Width = 66
-        '
-        'Column74
-        '
-        Me.Column74.HeaderText = "Column74"
-        Me.Column74.Name = "Column74"
-        Me.Column74.Width = 66
-        '
-        'DataGridViewTextBoxColumn21
-        '
-        Me.DataGridViewTextBoxColumn21.HeaderText = "DataGridViewTextBoxColumn21"
-        Me.DataGridViewTextBoxColumn21.Name = "DataGridViewTextBoxColumn21"
-        Me.DataGridViewTextBoxColumn21.Width = 110
-        '
-        'FamilynoDataGridViewTextBoxColumn2
-        '
-        Me.FamilynoDataGridViewTextBoxColumn2.DataPropertyName = "family_no"
-        Me.FamilynoDataGridViewTextBoxColumn2.HeaderText = "family_no"
-        Me.FamilynoDataGridViewTextBoxColumn2.Name = "FamilynoDataGridViewTextBoxColumn2"
-        Me.FamilynoDataGridViewTextBoxColumn2.Visible = False
-        '
-        'FamipatnoDataGridViewTextBoxColumn2
-        '
-        Me.FamipatnoDataGridViewTextBoxColumn2.DataPropertyName = "fami_pat_no"
-        Me.FamipatnoDataGridViewTextBoxColumn2.HeaderText = "fami_pat_no"
-        Me.FamipatnoDataGridViewTextBoxColumn2.Name = "FamipatnoDataGridViewTextBoxColumn2"
-        Me.FamipatnoDataGridViewTextBoxColumn2.Visible = False
-        '
-        'Column71
-        '
-        Me.Column71.HeaderText = "Column71"
-        Me.Column71.Name = "Column71"
-        Me.Column71.Width = 66
-        '
-        'Column72
-        '
-        Me.Column72.HeaderText = "Column72"
-        Me.Column72.Name = "Column72"
-        Me.Column72.Width = 66
-        '
-        'DataGridViewTextBoxColumn20
-        '
-        Me.DataGridViewTextBoxColumn20.HeaderText = "DataGridViewTextBoxColumn20"
-        Me.DataGridViewTextBoxColumn20.Name = "DataGridViewTextBoxColumn20"
-        Me.DataGridViewTextBoxColumn20.Width = 110
-        '
-        'FamilynoDataGridViewTextBoxColumn1
-        '
-        Me.FamilynoDataGridViewTextBoxColumn1.DataPropertyName = "family_no"
-        Me.FamilynoDataGridViewTextBoxColumn1.HeaderText = "family_no"
-        Me.FamilynoDataGridViewTextBoxColumn1.Name = "FamilynoDataGridViewTextBoxColumn1"
-        Me.FamilynoDataGridViewTextBoxColumn1.Visible = False
-        '
-        'FamipatnoDataGridViewTextBoxColumn1
-        '
-        Me.FamipatnoDataGridViewTextBoxColumn1.DataPropertyName = "fami_pat_no"
-        Me.FamipatnoDataGridViewTextBoxColumn1.HeaderText = "fami_pat_no"
-        Me.FamipatnoDataGridViewTextBoxColumn1.Name = "FamipatnoDataGridViewTextBoxColumn1"
-        Me.FamipatnoDataGridViewTextBoxColumn1.Visible = False
-        '
         'Change1mstBindingSource
         '
         Me.Change1mstBindingSource.DataMember = "change1_mst"
@@ -7808,6 +9005,13 @@ Partial Class Form1
         'Change1_mstTableAdapter
         '
         Me.Change1_mstTableAdapter.ClearBeforeFill = True
+        '
+        'anoincome_fami_pat_no_colum
+        '
+        Me.anoincome_fami_pat_no_colum.DataPropertyName = "fami_pat_no"
+        Me.anoincome_fami_pat_no_colum.HeaderText = "fami_pat_no"
+        Me.anoincome_fami_pat_no_colum.Name = "anoincome_fami_pat_no_colum"
+        Me.anoincome_fami_pat_no_colum.Visible = False
         '
         'Child_edu_tbl_upvalBindingSource
         '
@@ -7841,31 +9045,11 @@ Partial Class Form1
         Me.FampattblBindingSource.DataMember = "fam_pat_tbl"
         Me.FampattblBindingSource.DataSource = Me.MoneyDataSet
         '
-        'anoincome_fam_pat_no_colum
-        '
-        Me.anoincome_fam_pat_no_colum.HeaderText = "anoincome_fam_pat_no_colum"
-        Me.anoincome_fam_pat_no_colum.Name = "anoincome_fam_pat_no_colum"
-        Me.anoincome_fam_pat_no_colum.Width = 110
-        '
         'DataGridViewTextBoxColumn3
         '
         Me.DataGridViewTextBoxColumn3.HeaderText = "DataGridViewTextBoxColumn3"
         Me.DataGridViewTextBoxColumn3.Name = "DataGridViewTextBoxColumn3"
         Me.DataGridViewTextBoxColumn3.Width = 110
-        '
-        'damageins_family_no_colum1
-        '
-        Me.damageins_family_no_colum1.DataPropertyName = "family_no"
-        Me.damageins_family_no_colum1.HeaderText = "family_no"
-        Me.damageins_family_no_colum1.Name = "damageins_family_no_colum1"
-        Me.damageins_family_no_colum1.Visible = False
-        '
-        'damageins_fami_pat_no_colum1
-        '
-        Me.damageins_fami_pat_no_colum1.DataPropertyName = "fami_pat_no"
-        Me.damageins_fami_pat_no_colum1.HeaderText = "fami_pat_no"
-        Me.damageins_fami_pat_no_colum1.Name = "damageins_fami_pat_no_colum1"
-        Me.damageins_fami_pat_no_colum1.Visible = False
         '
         'DataGridViewTextBoxColumn4
         '
@@ -7887,20 +9071,6 @@ Partial Class Form1
         Me.DataGridViewTextBoxColumn5.HeaderText = "DataGridViewTextBoxColumn5"
         Me.DataGridViewTextBoxColumn5.Name = "DataGridViewTextBoxColumn5"
         Me.DataGridViewTextBoxColumn5.Width = 110
-        '
-        'lifeins_family_no_colum1
-        '
-        Me.lifeins_family_no_colum1.DataPropertyName = "family_no"
-        Me.lifeins_family_no_colum1.HeaderText = "family_no"
-        Me.lifeins_family_no_colum1.Name = "lifeins_family_no_colum1"
-        Me.lifeins_family_no_colum1.Visible = False
-        '
-        'lifeins_fami_pat_no_colum1
-        '
-        Me.lifeins_fami_pat_no_colum1.DataPropertyName = "fami_pat_no"
-        Me.lifeins_fami_pat_no_colum1.HeaderText = "fami_pat_no"
-        Me.lifeins_fami_pat_no_colum1.Name = "lifeins_fami_pat_no_colum1"
-        Me.lifeins_fami_pat_no_colum1.Visible = False
         '
         'DataGridViewTextBoxColumn6
         '
@@ -8119,174 +9289,6 @@ Partial Class Form1
         '
         Me.MoneyDataSet.DataSetName = "moneyDataSet"
         Me.MoneyDataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
-        '
-        'TableAdapterManager
-        '
-        Me.TableAdapterManager.all_income_tblTableAdapter = Me.All_income_tblTableAdapter
-        Me.TableAdapterManager.ano_imcome_tblTableAdapter = Me.Ano_imcome_tblTableAdapter
-        Me.TableAdapterManager.arrd_found_tblTableAdapter = Me.Arrd_found_tblTableAdapter
-        Me.TableAdapterManager.arrd_found_tbl1TableAdapter = Me.Arrd_found_tbl1TableAdapter
-        Me.TableAdapterManager.arrd_found_tbl2TableAdapter = Me.Arrd_found_tbl2TableAdapter
-        Me.TableAdapterManager.arrd_found_tbl3TableAdapter = Me.Arrd_found_tbl3TableAdapter
-        Me.TableAdapterManager.bus_bene_tblTableAdapter = Me.Bus_bene_tblTableAdapter
-        Me.TableAdapterManager.bus_bene_tbl1TableAdapter = Me.Bus_bene_tbl1TableAdapter
-        Me.TableAdapterManager.child_edu_tbl1TableAdapter = Me.Child_edu_tbl1TableAdapter
-        Me.TableAdapterManager.child_edu_tbl2TableAdapter = Me.Child_edu_tbl2TableAdapter
-        Me.TableAdapterManager.child_edu_tbl3TableAdapter = Me.Child_edu_tbl3TableAdapter
-        Me.TableAdapterManager.child_edu_tbl4TableAdapter = Me.Child_edu_tbl4TableAdapter
-        Me.TableAdapterManager.child_edu_tbl5TableAdapter = Me.Child_edu_tbl5TableAdapter
-        Me.TableAdapterManager.child_edu_tbl6TableAdapter = Me.Child_edu_tbl6TableAdapter
-        Me.TableAdapterManager.child_edu_tbl7TableAdapter = Me.Child_edu_tbl7TableAdapter
-        Me.TableAdapterManager.child_edu_tbl8TableAdapter = Me.Child_edu_tbl8TableAdapter
-        Me.TableAdapterManager.child_mar_tblTableAdapter = Me.Child_mar_tblTableAdapter
-        Me.TableAdapterManager.damage_ins_tblTableAdapter = Me.Damage_ins_tblTableAdapter
-        Me.TableAdapterManager.durable_goods_tblTableAdapter = Me.Durable_goods_tblTableAdapter
-        Me.TableAdapterManager.eme_ano_income_tblTableAdapter = Me.Eme_ano_income_tblTableAdapter
-        Me.TableAdapterManager.eme_chi_edu_tbl1_1TableAdapter = Me.Eme_chi_edu_tbl1_1TableAdapter
-        Me.TableAdapterManager.eme_chi_edu_tbl1_2TableAdapter = Me.Eme_chi_edu_tbl1_2TableAdapter
-        Me.TableAdapterManager.eme_chi_edu_tbl1_3TableAdapter = Me.Eme_chi_edu_tbl1_3TableAdapter
-        Me.TableAdapterManager.eme_chi_edu_tbl1_4TableAdapter = Me.Eme_chi_edu_tbl1_4TableAdapter
-        Me.TableAdapterManager.eme_chi_edu_tbl1_5TableAdapter = Me.Eme_chi_edu_tbl1_5TableAdapter
-        Me.TableAdapterManager.eme_chi_edu_tbl1_6TableAdapter = Me.Eme_chi_edu_tbl1_6TableAdapter
-        Me.TableAdapterManager.eme_chi_edu_tbl1_7TableAdapter = Me.Eme_chi_edu_tbl1_7TableAdapter
-        Me.TableAdapterManager.eme_chi_edu_tbl1_8TableAdapter = Me.Eme_chi_edu_tbl1_8TableAdapter
-        Me.TableAdapterManager.eme_chi_edu_tbl2_1TableAdapter = Me.Eme_chi_edu_tbl2_1TableAdapter
-        Me.TableAdapterManager.eme_chi_edu_tbl2_2TableAdapter = Me.Eme_chi_edu_tbl2_2TableAdapter
-        Me.TableAdapterManager.eme_chi_edu_tbl2_3TableAdapter = Me.Eme_chi_edu_tbl2_3TableAdapter
-        Me.TableAdapterManager.eme_chi_edu_tbl2_4TableAdapter = Me.Eme_chi_edu_tbl2_4TableAdapter
-        Me.TableAdapterManager.eme_chi_edu_tbl2_5TableAdapter = Me.Eme_chi_edu_tbl2_5TableAdapter
-        Me.TableAdapterManager.eme_chi_edu_tbl2_6TableAdapter = Me.Eme_chi_edu_tbl2_6TableAdapter
-        Me.TableAdapterManager.eme_chi_edu_tbl2_7TableAdapter = Me.Eme_chi_edu_tbl2_7TableAdapter
-        Me.TableAdapterManager.eme_chi_edu_tbl2_8TableAdapter = Me.Eme_chi_edu_tbl2_8TableAdapter
-        Me.TableAdapterManager.eme_chi_edu_tbl3_1TableAdapter = Me.Eme_chi_edu_tbl3_1TableAdapter
-        Me.TableAdapterManager.eme_chi_edu_tbl3_2TableAdapter = Me.Eme_chi_edu_tbl3_2TableAdapter
-        Me.TableAdapterManager.eme_chi_edu_tbl3_3TableAdapter = Me.Eme_chi_edu_tbl3_3TableAdapter
-        Me.TableAdapterManager.eme_chi_edu_tbl3_4TableAdapter = Me.Eme_chi_edu_tbl3_4TableAdapter
-        Me.TableAdapterManager.eme_chi_edu_tbl3_5TableAdapter = Me.Eme_chi_edu_tbl3_5TableAdapter
-        Me.TableAdapterManager.eme_chi_edu_tbl3_6TableAdapter = Me.Eme_chi_edu_tbl3_6TableAdapter
-        Me.TableAdapterManager.eme_chi_edu_tbl3_7TableAdapter = Me.Eme_chi_edu_tbl3_7TableAdapter
-        Me.TableAdapterManager.eme_chi_edu_tbl3_8TableAdapter = Me.Eme_chi_edu_tbl3_8TableAdapter
-        Me.TableAdapterManager.eme_chi_edu_tbl4_1TableAdapter = Me.Eme_chi_edu_tbl4_1TableAdapter
-        Me.TableAdapterManager.eme_chi_edu_tbl4_2TableAdapter = Me.Eme_chi_edu_tbl4_2TableAdapter
-        Me.TableAdapterManager.eme_chi_edu_tbl4_3TableAdapter = Me.Eme_chi_edu_tbl4_3TableAdapter
-        Me.TableAdapterManager.eme_chi_edu_tbl4_4TableAdapter = Me.Eme_chi_edu_tbl4_4TableAdapter
-        Me.TableAdapterManager.eme_chi_edu_tbl4_5TableAdapter = Me.Eme_chi_edu_tbl4_5TableAdapter
-        Me.TableAdapterManager.eme_chi_edu_tbl4_6TableAdapter = Me.Eme_chi_edu_tbl4_6TableAdapter
-        Me.TableAdapterManager.eme_chi_edu_tbl4_7TableAdapter = Me.Eme_chi_edu_tbl4_7TableAdapter
-        Me.TableAdapterManager.eme_chi_edu_tbl4_8TableAdapter = Me.Eme_chi_edu_tbl4_8TableAdapter
-        Me.TableAdapterManager.eme_chi_mar_tblTableAdapter = Me.Eme_chi_mar_tblTableAdapter
-        Me.TableAdapterManager.eme_chi_mar_tbl1TableAdapter = Me.Eme_chi_mar_tbl1TableAdapter
-        Me.TableAdapterManager.eme_chi_mar_tbl2TableAdapter = Me.Eme_chi_mar_tbl2TableAdapter
-        Me.TableAdapterManager.eme_chi_mar_tbl3TableAdapter = Me.Eme_chi_mar_tbl3TableAdapter
-        Me.TableAdapterManager.eme_damage_ins_tblTableAdapter = Me.Eme_damage_ins_tblTableAdapter
-        Me.TableAdapterManager.eme_dura_goods_tblTableAdapter = Me.Eme_dura_goods_tblTableAdapter
-        Me.TableAdapterManager.eme_dura_goods_tbl1TableAdapter = Me.Eme_dura_goods_tbl1TableAdapter
-        Me.TableAdapterManager.eme_dura_goods_tbl2TableAdapter = Me.Eme_dura_goods_tbl2TableAdapter
-        Me.TableAdapterManager.eme_dura_goods_tbl3TableAdapter = Me.Eme_dura_goods_tbl3TableAdapter
-        Me.TableAdapterManager.eme_house_tblTableAdapter = Me.Eme_house_tblTableAdapter
-        Me.TableAdapterManager.eme_house_tbl1TableAdapter = Me.Eme_house_tbl1TableAdapter
-        Me.TableAdapterManager.eme_house_tbl2TableAdapter = Me.Eme_house_tbl2TableAdapter
-        Me.TableAdapterManager.eme_house_tbl3TableAdapter = Me.Eme_house_tbl3TableAdapter
-        Me.TableAdapterManager.eme_leisure_tblTableAdapter = Me.Eme_leisure_tblTableAdapter
-        Me.TableAdapterManager.eme_leisure_tbl1TableAdapter = Me.Eme_leisure_tbl1TableAdapter
-        Me.TableAdapterManager.eme_leisure_tbl2TableAdapter = Me.Eme_leisure_tbl2TableAdapter
-        Me.TableAdapterManager.eme_leisure_tbl3TableAdapter = Me.Eme_leisure_tbl3TableAdapter
-        Me.TableAdapterManager.eme_life_ins_tblTableAdapter = Me.Eme_life_ins_tblTableAdapter
-        Me.TableAdapterManager.eme_loan_tblTableAdapter = Me.Eme_loan_tblTableAdapter
-        Me.TableAdapterManager.eme_re_interd_tblTableAdapter = Me.Eme_re_interd_tblTableAdapter
-        Me.TableAdapterManager.eme_second_life_tblTableAdapter = Me.Eme_second_life_tblTableAdapter
-        Me.TableAdapterManager.eme_second_life_tbl1TableAdapter = Me.Eme_second_life_tbl1TableAdapter
-        Me.TableAdapterManager.eme_second_life_tbl2TableAdapter = Me.Eme_second_life_tbl2TableAdapter
-        Me.TableAdapterManager.eme_second_life_tbl3TableAdapter = Me.Eme_second_life_tbl3TableAdapter
-        Me.TableAdapterManager.eme_soc_ins_tblTableAdapter = Me.Eme_soc_ins_tblTableAdapter
-        Me.TableAdapterManager.eme_tax_tblTableAdapter = Me.Eme_tax_tblTableAdapter
-        Me.TableAdapterManager.eme_tmp_income_tblTableAdapter = Me.Eme_tmp_income_tblTableAdapter
-        Me.TableAdapterManager.emergency_pat_tblTableAdapter = Me.Emergency_pat_tblTableAdapter
-        Me.TableAdapterManager.emergency_pat_tbl1TableAdapter = Me.Emergency_pat_tbl1TableAdapter
-        Me.TableAdapterManager.emergency_pat_tbl2TableAdapter = Me.Emergency_pat_tbl2TableAdapter
-        Me.TableAdapterManager.emergency_pat_tbl3TableAdapter = Me.Emergency_pat_tbl3TableAdapter
-        Me.TableAdapterManager.fam_pat_tblTableAdapter = Me.Fam_pat_tblTableAdapter
-        Me.TableAdapterManager.fam_stru_tblTableAdapter = Me.Fam_stru_tblTableAdapter
-        Me.TableAdapterManager.fin_asset_tblTableAdapter = Me.Fin_asset_tblTableAdapter
-        Me.TableAdapterManager.house_tblTableAdapter = Me.House_tblTableAdapter
-        Me.TableAdapterManager.leisure_tblTableAdapter = Me.Leisure_tblTableAdapter
-        Me.TableAdapterManager.life_ins_tblTableAdapter = Me.Life_ins_tblTableAdapter
-        Me.TableAdapterManager.loan_tblTableAdapter = Me.Loan_tblTableAdapter
-        Me.TableAdapterManager.oth_income_tblTableAdapter = Me.Oth_income_tblTableAdapter
-        Me.TableAdapterManager.payment_tblTableAdapter = Me.Payment_tblTableAdapter
-        Me.TableAdapterManager.re_interd_tblTableAdapter = Me.Re_interd_tblTableAdapter
-        Me.TableAdapterManager.real_estate_tblTableAdapter = Me.Real_estate_tblTableAdapter
-        Me.TableAdapterManager.second_life_tblTableAdapter = Me.Second_life_tblTableAdapter
-        Me.TableAdapterManager.soc_ins_tblTableAdapter = Me.Soc_ins_tblTableAdapter
-        Me.TableAdapterManager.surpen_fai_tblTableAdapter = Me.Surpen_fai_tblTableAdapter
-        Me.TableAdapterManager.surpen_fai_tbl1TableAdapter = Me.Surpen_fai_tbl1TableAdapter
-        Me.TableAdapterManager.tax_tblTableAdapter = Me.Tax_tblTableAdapter
-        Me.TableAdapterManager.tmp_imcome_tblTableAdapter = Me.Tmp_imcome_tblTableAdapter
-        Me.TableAdapterManager.UpdateOrder = MONEY_BALANCE_PLANNING.moneyDataSetTableAdapters.TableAdapterManager.UpdateOrderOption.InsertUpdateDelete
-        '
-        'Fam_stru_tblTableAdapter
-        '
-        Me.Fam_stru_tblTableAdapter.ClearBeforeFill = True
-        '
-        'Increase_budget_pay_tblTableAdapter
-        '
-        Me.Increase_budget_pay_tblTableAdapter.ClearBeforeFill = True
-        '
-        'Edu_mstTableAdapter
-        '
-        Me.Edu_mstTableAdapter.ClearBeforeFill = True
-        '
-        'Child_edu_tblTableAdapter
-        '
-        Me.Child_edu_tblTableAdapter.ClearBeforeFill = True
-        '
-        'Child_edu_tbl3BindingSource
-        '
-        Me.Child_edu_tbl3BindingSource.DataMember = "child_edu_tbl3"
-        Me.Child_edu_tbl3BindingSource.DataSource = Me.MoneyDataSet
-        '
-        'Child_edu_tbl3TableAdapter
-        '
-        Me.Child_edu_tbl3TableAdapter.ClearBeforeFill = True
-        '
-        'Child_edu_tbl4BindingSource
-        '
-        Me.Child_edu_tbl4BindingSource.DataMember = "child_edu_tbl4"
-        Me.Child_edu_tbl4BindingSource.DataSource = Me.MoneyDataSet
-        '
-        'Child_edu_tbl4TableAdapter
-        '
-        Me.Child_edu_tbl4TableAdapter.ClearBeforeFill = True
-        '
-        'Fam_pat_tblTableAdapter
-        '
-        Me.Fam_pat_tblTableAdapter.ClearBeforeFill = True
-        '
-        'Child_edu_tbl1TableAdapter
-        '
-        Me.Child_edu_tbl1TableAdapter.ClearBeforeFill = True
-        '
-        'Child_edu_tbl1BindingSource
-        '
-        Me.Child_edu_tbl1BindingSource.DataMember = "child_edu_tbl1"
-        Me.Child_edu_tbl1BindingSource.DataSource = Me.MoneyDataSet
-        '
-        'Eme_chi_edu_tblTableAdapter
-        '
-        Me.Eme_chi_edu_tblTableAdapter.ClearBeforeFill = True
-        '
-        'Eme_chi_edu_tbl4_6BindingSource
-        '
-        Me.Eme_chi_edu_tbl4_6BindingSource.DataMember = "eme_chi_edu_tbl4_6"
-        Me.Eme_chi_edu_tbl4_6BindingSource.DataSource = Me.MoneyDataSet
-        '
-        'Eme_chi_edu_tbl4_6TableAdapter
-        '
-        Me.Eme_chi_edu_tbl4_6TableAdapter.ClearBeforeFill = True
-        '
-        'Fin_asset_tbl1TableAdapter
-        '
-        Me.Fin_asset_tbl1TableAdapter.ClearBeforeFill = True
     End Sub
 
 End Class
