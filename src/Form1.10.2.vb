@@ -122,7 +122,11 @@ Partial Public Class Form1
                 ' This fill sits in the help-text chain rather than the fill chain. Selecting
                 ' 今後の収支 therefore runs two blocks: this one first, then the future_inc_tbl and
                 ' future_pay_tbl fills further down. A change to what this tab loads may need both
-                ' places.
+                ' places. The future totals are stored first, so the fill shows them.
+                cals.plan_sel_family_no = plan_sel_family_no
+                cals.sel_fami_pat_no = sel_fami_pat_no
+                cals.all_inc_cals(Me)
+                cals.all_pay_cals(Me)
                 Me.Fam_pat_tbl_f1TableAdapter.Fill(Me.MoneyDataSet.fam_pat_tbl_f1, CType(Me.plan_sel_family_no.Text, Integer), CType(Me.sel_fami_pat_no.Text, Integer))
             End If
 

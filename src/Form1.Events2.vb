@@ -316,6 +316,9 @@ Partial Public Class Form1
         Me.LifeinstblBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
         Me.Life_ins_tblTableAdapter.Fill(Me.MoneyDataSet.life_ins_tbl, CInt(plan_sel_family_no.Text), CInt(sel_fami_pat_no.Text))
+        cals.plan_sel_family_no = plan_sel_family_no
+        cals.sel_fami_pat_no = sel_fami_pat_no
+        cals.ins_cals(Me)
     End Sub
 
 #End Region
@@ -400,6 +403,9 @@ Partial Public Class Form1
         Me.DamageinstblBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
         Me.Damage_ins_tblTableAdapter.Fill(Me.MoneyDataSet.damage_ins_tbl, CInt(plan_sel_family_no.Text), CInt(sel_fami_pat_no.Text))
+        cals.plan_sel_family_no = plan_sel_family_no
+        cals.sel_fami_pat_no = sel_fami_pat_no
+        cals.ins_cals(Me)
     End Sub
 
 #End Region
@@ -464,6 +470,9 @@ Partial Public Class Form1
         Me.AllincometblBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
         Me.All_income_tblTableAdapter.Fill(Me.MoneyDataSet.all_income_tbl, CInt(plan_sel_family_no.Text), CInt(sel_fami_pat_no.Text))
+        cals.plan_sel_family_no = plan_sel_family_no
+        cals.sel_fami_pat_no = sel_fami_pat_no
+        cals.inc_cals(Me)
     End Sub
 
 #End Region
@@ -524,6 +533,9 @@ Partial Public Class Form1
         Me.OthincometblBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
         Me.Oth_income_tblTableAdapter.Fill(Me.MoneyDataSet.oth_income_tbl, CInt(plan_sel_family_no.Text), CInt(sel_fami_pat_no.Text))
+        cals.plan_sel_family_no = plan_sel_family_no
+        cals.sel_fami_pat_no = sel_fami_pat_no
+        cals.inc_cals(Me)
     End Sub
 
 #End Region
@@ -580,6 +592,9 @@ Partial Public Class Form1
         Me.ReinterdtblBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
         Me.Re_interd_tblTableAdapter.Fill(Me.MoneyDataSet.re_interd_tbl, CInt(plan_sel_family_no.Text), CInt(sel_fami_pat_no.Text))
+        cals.plan_sel_family_no = plan_sel_family_no
+        cals.sel_fami_pat_no = sel_fami_pat_no
+        cals.inc_cals(Me)
     End Sub
 
 #End Region
@@ -632,6 +647,9 @@ Partial Public Class Form1
         Me.TmpimcometblBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
         Me.Tmp_imcome_tblTableAdapter.Fill(Me.MoneyDataSet.tmp_imcome_tbl, CInt(plan_sel_family_no.Text), CInt(sel_fami_pat_no.Text))
+        cals.plan_sel_family_no = plan_sel_family_no
+        cals.sel_fami_pat_no = sel_fami_pat_no
+        cals.inc_cals(Me)
     End Sub
 
 #End Region
@@ -688,6 +706,9 @@ Partial Public Class Form1
         Me.AnoimcometblBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
         Me.Ano_imcome_tblTableAdapter.Fill(Me.MoneyDataSet.ano_imcome_tbl, CInt(plan_sel_family_no.Text), CInt(sel_fami_pat_no.Text))
+        cals.plan_sel_family_no = plan_sel_family_no
+        cals.sel_fami_pat_no = sel_fami_pat_no
+        cals.inc_cals(Me)
     End Sub
 
 #End Region
@@ -742,6 +763,9 @@ Partial Public Class Form1
         Me.SocinstblBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
         Me.Soc_ins_tblTableAdapter.Fill(Me.MoneyDataSet.soc_ins_tbl, CInt(plan_sel_family_no.Text), CInt(sel_fami_pat_no.Text))
+        cals.plan_sel_family_no = plan_sel_family_no
+        cals.sel_fami_pat_no = sel_fami_pat_no
+        cals.inc_cals(Me)
     End Sub
 
 #End Region
@@ -796,6 +820,9 @@ Partial Public Class Form1
         Me.TaxtblBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
         Me.Tax_tblTableAdapter.Fill(Me.MoneyDataSet.tax_tbl, CInt(plan_sel_family_no.Text), CInt(sel_fami_pat_no.Text))
+        cals.plan_sel_family_no = plan_sel_family_no
+        cals.sel_fami_pat_no = sel_fami_pat_no
+        cals.inc_cals(Me)
     End Sub
 
 #End Region
