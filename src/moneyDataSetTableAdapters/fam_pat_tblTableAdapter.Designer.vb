@@ -2895,7 +2895,7 @@ Namespace moneyDataSetTableAdapters
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Overridable Function disp_inc_all_up(ByVal disp_inc_yearall As Integer, ByVal disp_inc_all As Integer, ByVal Original_family_no As Integer, ByVal Original_fami_pat_no As Integer) As Integer
+        Public Overloads Overridable Function disp_inc_all_up(ByVal disp_inc_all As Integer, ByVal disp_inc_yearall As Integer, ByVal Original_family_no As Integer, ByVal Original_fami_pat_no As Integer) As Integer
             Dim command As Global.System.Data.SqlServerCe.SqlCeCommand = Me.CommandCollection(4)
             command.Parameters(0).Value = CType(disp_inc_yearall,Integer)
             command.Parameters(1).Value = CType(disp_inc_all,Integer)
@@ -2942,7 +2942,7 @@ Namespace moneyDataSetTableAdapters
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Overridable Function eme_damage_ins_up(ByVal eme_damege_ins_yearall As Decimal, ByVal eme_damega_ins_all As Decimal, ByVal Original_family_no As Integer, ByVal Original_fami_pat_no As Integer) As Integer
+        Public Overloads Overridable Function eme_damage_ins_up(ByVal eme_damega_ins_all As Decimal, ByVal eme_damege_ins_yearall As Decimal, ByVal Original_family_no As Integer, ByVal Original_fami_pat_no As Integer) As Integer
             Dim command As Global.System.Data.SqlServerCe.SqlCeCommand = Me.CommandCollection(6)
             command.Parameters(0).Value = CType(eme_damege_ins_yearall,Decimal)
             command.Parameters(1).Value = CType(eme_damega_ins_all,Decimal)
@@ -2966,7 +2966,7 @@ Namespace moneyDataSetTableAdapters
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Overridable Function eme_disp_all_up(ByVal eme_disp_yearall As Integer, ByVal eme_disp_all As Integer, ByVal Original_family_no As Integer, ByVal Original_fami_pat_no As Integer) As Integer
+        Public Overloads Overridable Function eme_disp_all_up(ByVal eme_disp_all As Integer, ByVal eme_disp_yearall As Integer, ByVal Original_family_no As Integer, ByVal Original_fami_pat_no As Integer) As Integer
             Dim command As Global.System.Data.SqlServerCe.SqlCeCommand = Me.CommandCollection(7)
             command.Parameters(0).Value = CType(eme_disp_yearall,Integer)
             command.Parameters(1).Value = CType(eme_disp_all,Integer)
@@ -2990,7 +2990,7 @@ Namespace moneyDataSetTableAdapters
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Overridable Function eme_ins_all_up(ByVal eme_ins_yearall As Decimal, ByVal eme_ins_all As Decimal, ByVal Original_family_no As Integer, ByVal Original_fami_pat_no As Integer) As Integer
+        Public Overloads Overridable Function eme_ins_all_up(ByVal eme_ins_all As Decimal, ByVal eme_ins_yearall As Decimal, ByVal Original_family_no As Integer, ByVal Original_fami_pat_no As Integer) As Integer
             Dim command As Global.System.Data.SqlServerCe.SqlCeCommand = Me.CommandCollection(8)
             command.Parameters(0).Value = CType(eme_ins_yearall,Decimal)
             command.Parameters(1).Value = CType(eme_ins_all,Decimal)
@@ -3014,7 +3014,7 @@ Namespace moneyDataSetTableAdapters
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Overridable Function eme_life_ins_all_up(ByVal eme_life_ins_yearall As Decimal, ByVal eme_life_ins_all As Decimal, ByVal Original_family_no As Integer, ByVal Original_fami_pat_no As Integer) As Integer
+        Public Overloads Overridable Function eme_life_ins_all_up(ByVal eme_life_ins_all As Decimal, ByVal eme_life_ins_yearall As Decimal, ByVal Original_family_no As Integer, ByVal Original_fami_pat_no As Integer) As Integer
             Dim command As Global.System.Data.SqlServerCe.SqlCeCommand = Me.CommandCollection(9)
             command.Parameters(0).Value = CType(eme_life_ins_yearall,Decimal)
             command.Parameters(1).Value = CType(eme_life_ins_all,Decimal)
@@ -3038,7 +3038,7 @@ Namespace moneyDataSetTableAdapters
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Overridable Function ins_all_up(ByVal ins_yearall As Decimal, ByVal ins_all As Decimal, ByVal Original_family_no As Integer, ByVal Original_fami_pat_no As Integer) As Integer
+        Public Overloads Overridable Function ins_all_up(ByVal ins_all As Decimal, ByVal ins_yearall As Decimal, ByVal Original_family_no As Integer, ByVal Original_fami_pat_no As Integer) As Integer
             Dim command As Global.System.Data.SqlServerCe.SqlCeCommand = Me.CommandCollection(10)
             command.Parameters(0).Value = CType(ins_yearall,Decimal)
             command.Parameters(1).Value = CType(ins_all,Decimal)
