@@ -2000,6 +2000,14 @@ INSERT INTO increase_budget_dep_tbl (family_no, fami_pat_no, deposi_up_per1, dep
     (1, 4, 0, 0, 0, 0, 0, 0, 0, 0, 0),
     (1, 5, 0, 0, 0, 0, 0, 0, 0, 0, 0);
 
+-- the living expenses of each pattern (支出 tab), one row its text boxes are bound to
+INSERT INTO payment_tbl (family_no, fami_pat_no, payment_no, food_budget, utilities_cost, line_news_cost, conv_goods_cost, medical_cost, unexplained_cost) VALUES
+    (1, 1, 1, 0, 0, 0, 0, 0, 0),
+    (1, 2, 1, 0, 0, 0, 0, 0, 0),
+    (1, 3, 1, 0, 0, 0, 0, 0, 0),
+    (1, 4, 1, 0, 0, 0, 0, 0, 0),
+    (1, 5, 1, 0, 0, 0, 0, 0, 0);
+
 -- future income item 6 and future spending item 3, which the fund transfer and the education total update
 INSERT INTO future_inc_tbl (family_no, fami_pat_no, future_inc_no, future_inc_name, future_inc_val) VALUES
     (1, 1, 6, '資産が働く＜利子・配当・不動産所得＞', 0),
