@@ -43,13 +43,13 @@ Partial Public Class Form1
         help_label.Text = "例：名前：山田太郎　続柄：（選択）本人　生年月日：（半角英数）1975/01/01 年齢：自動計算 職業：（全角ひらがな）会社員 性別：（選択）男"
     End Sub
 
-    Private Sub financal_asset_group_Enter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub financal_asset_group_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles financal_asset_group.Enter
         ' Amounts are in 万円 (units of 10,000 yen), so an entry of 300 means 3,000,000 yen. Every
         ' section after this one uses the same unit.
         help_label.Text = "金融資産ヘルプ　金額は「万円」で入力してください。"
     End Sub
 
-    Private Sub real_estate_group_Enter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub real_estate_group_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles real_estate_group.Enter
         help_label.Text = "不動産ヘルプ　金額は「万円」で入力してください。"
     End Sub
 
