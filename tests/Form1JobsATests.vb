@@ -1,0 +1,255 @@
+Imports System.Data.SqlServerCe
+Imports System.Reflection
+Imports App = MONEY_BALANCE_PLANNING.My
+
+''' <summary>
+''' Form1 の入力（J11〜J17、J22、J36、J37）。Form2 の「編集」と同じく、既定のインスタンスに家族1・パターン1 を入れて開き、
+''' 利用者と同じくタブを選び、表に入力し、チェックを押して、money.sdf の新しいコピーを読む。
+''' </summary>
+Public Class Form1JobsATests
+    Implements IDisposable
+
+    Public Sub New()
+        FreshDb()
+        AutoCloseMessages()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            f.Dispose()
+        Next
+    End Sub
+
+    Private Shared Sub Exec(ByVal sql As String)
+        Using conn As New SqlCeConnection(App.MySettings.Default.moneyConnectionString)
+            conn.Open()
+            Using cmd As New SqlCeCommand(sql, conn)
+                cmd.ExecuteNonQuery()
+            End Using
+        End Using
+    End Sub
+
+    Private Shared Function Scalar(ByVal sql As String) As Object
+        Using conn As New SqlCeConnection(App.MySettings.Default.moneyConnectionString)
+            conn.Open()
+            Using cmd As New SqlCeCommand(sql, conn)
+                Return cmd.ExecuteScalar()
+            End Using
+        End Using
+    End Function
+
+    '編集中の Form1（Form2 の編集ボタンと同じ値）
+    Private Shared Function OpenForm1() As Form1
+        Dim f As Form1 = App.MyProject.Forms.Form1
+        f.plan_sel_family_no.Text = 1
+        f.sel_fami_pat_no.Text = 1
+        f.Show()
+        Application.DoEvents()
+        Return f
+    End Function
+
+    Private Shared Sub SelectTab(ByVal f As Form1, ByVal tab As TabPage)
+        f.main_program_tabcontrol.SelectedTab = tab
+        Application.DoEvents()
+    End Sub
+
+    '利用者と同じく、セルに入って文字を入れ、隣のセルへ移る（移れたら True）
+    Private Shared Function TypeCell(ByVal g As DataGridView, ByVal col As Integer, ByVal row As Integer, ByVal text As String) As Boolean
+        g.Focus()
+        g.CurrentCell = g(col, row)
+        Application.DoEvents()
+        row = g.CurrentCell.RowIndex
+        g.BeginEdit(True)
+        g.EditingControl.Text = text
+        g.CurrentCell = g(If(col = 0, 1, col - 1), row)
+        Application.DoEvents()
+        Return g.CurrentCell.ColumnIndex <> col
+    End Function
+
+    '新しい行に入力して、表の行として保存されたか
+    Private Shared Sub AssertNewRowSaved(ByVal g As DataGridView, ByVal col As Integer, ByVal text As String, ByVal table As String, ByVal column As String)
+        Assert.True(TypeCell(g, col, g.NewRowIndex, text), g.Name)
+        Assert.Equal(1L, Scalar("SELECT count(*) FROM " & table & " WHERE family_no = 1 AND fami_pat_no = 1 AND " & column & " = '" & text & "'"))
+        Assert.Equal(text, Convert.ToString(g(col, 0).Value))
+    End Sub
+
+    '入力欄を離れた時の検証（Validating、Validated）を起こす
+    Private Shared Sub RaiseValidated(ByVal c As Control)
+        Dim ce As New System.ComponentModel.CancelEventArgs
+        GetType(Control).GetMethod("OnValidating", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {ce})
+        Assert.False(ce.Cancel)
+        GetType(Control).GetMethod("OnValidated", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {EventArgs.Empty})
+    End Sub
+
+    'チェックボックスを押す（Checked が変わり Click が起きる）
+    Private Shared Sub ClickCheck(ByVal c As CheckBox)
+        GetType(CheckBox).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {EventArgs.Empty})
+    End Sub
+
+    <Fact>
+    Public Sub J11_selecting_a_tab_loads_its_rows()
+        Exec("INSERT INTO fin_asset_tbl (family_no, fami_pat_no, product_name, balance) VALUES (1, 1, '定期預金', 300)")
+        Exec("INSERT INTO house_tbl (family_no, fami_pat_no, house_val) VALUES (1, 1, 120)")
+        Exec("INSERT INTO fin_asset_tbl (family_no, fami_pat_no, product_name, balance) VALUES (1, 2, '別のパターン', 1)")
+        Dim f = OpenForm1()
+        Assert.Equal(0, f.MoneyDataSet.Tables("fin_asset_tbl").Rows.Count)
+
+        SelectTab(f, f.financial_assets_tab)
+        Assert.Equal("金融資産 のタブが選択されています。", f.help_label.Text)
+        Assert.Equal(1, f.MoneyDataSet.Tables("fin_asset_tbl").Rows.Count)
+        Assert.Equal("定期預金", f.financal_asset_datalist.Rows(0).Cells("asset_product_name_colum").Value)
+
+        SelectTab(f, f.future_lifeeve_tab)
+        Assert.Equal(120, CInt(f.house_datalist.Rows(0).Cells("house_houseval_colum").Value))
+    End Sub
+
+    <Fact>
+    Public Sub J12_family_grid_rejects_a_same_name_and_updates_the_child_school_status()
+        Exec("INSERT INTO fam_stru_tbl (family_no, fami_pat_no, fam_stru_no, fam_name, relation_mno, fam_birthday, sex_mno, age) VALUES (1, 1, 2, '山田 一郎', '子供１', '2015/06/10', '男', 8)")
+        Dim f = OpenForm1()
+        Dim g = f.profile_family_datalist
+        Assert.Equal("山田 一郎", g(0, 1).Value)
+
+        '本人と同じ名前は受け付けない
+        Assert.False(TypeCell(g, 0, 1, "山田 太郎"))
+        Assert.Equal("同じ名前がありますので変更してください。", g.Rows(1).ErrorText)
+        Assert.Single(Messages)
+
+        '名前を直すと、子供１の教育の行に名前と基準日（2024/04/01）の学年が入る
+        g.EditingControl.Text = "山田 二郎"
+        g.CurrentCell = g(1, 1)
+        Application.DoEvents()
+        Assert.Equal("山田 二郎", Scalar("SELECT child_edu_fs_no FROM child_edu_tbl WHERE family_no = 1 AND fami_pat_no = 1 AND child_edu_no = 1"))
+        Assert.Equal("小学校", Scalar("SELECT sch_status_mno FROM child_edu_tbl WHERE family_no = 1 AND fami_pat_no = 1 AND child_edu_no = 1"))
+        Assert.Equal(2L, Scalar("SELECT sch_status_grade FROM child_edu_tbl WHERE family_no = 1 AND fami_pat_no = 1 AND child_edu_no = 1"))
+    End Sub
+
+    <Fact>
+    Public Sub J13_plan_check_boxes_write_the_pattern_and_the_scenario()
+        Dim f = OpenForm1()
+
+        ClickCheck(f.all_income_chk)
+        Assert.Equal(1L, Scalar("SELECT all_income_chk FROM fam_pat_tbl WHERE family_no = 1 AND fami_pat_no = 1"))
+        ClickCheck(f.all_income_chk)
+        Assert.Equal(0L, Scalar("SELECT all_income_chk FROM fam_pat_tbl WHERE family_no = 1 AND fami_pat_no = 1"))
+
+        ClickCheck(f.subinc_house_chk)
+        Assert.Equal(1L, Scalar("SELECT house_chk FROM emergency_pat_tbl WHERE family_no = 1 AND fami_pat_no = 1 AND emergency_pat_no = 4"))
+        Assert.Equal(0L, Scalar("SELECT count(*) FROM emergency_pat_tbl WHERE house_chk = 1 AND NOT (family_no = 1 AND fami_pat_no = 1 AND emergency_pat_no = 4)"))
+    End Sub
+
+    <Fact>
+    Public Sub J14_asset_real_estate_loan_and_insurance_grids_save()
+        Exec("UPDATE fam_pat_tbl SET li_ins_yearall = 120000, da_ins_yearall = 30000 WHERE family_no = 1 AND fami_pat_no = 1")
+        Dim f = OpenForm1()
+        SelectTab(f, f.financial_assets_tab)
+
+        AssertNewRowSaved(f.financal_asset_datalist, 1, "定期預金", "fin_asset_tbl", "product_name")
+        AssertNewRowSaved(f.real_estate_datalist, 0, "自宅", "real_estate_tbl", "real_estate_name")
+        AssertNewRowSaved(f.loan_datalist, 1, "山田 太郎", "loan_tbl", "nominee")
+        AssertNewRowSaved(f.damage_ins_datalist, 5, "2020", "damage_ins_tbl", "cont_year")
+        AssertNewRowSaved(f.life_ins_datalist, 6, "2018", "life_ins_tbl", "cont_year")
+
+        '保険を保存すると、生命保険と損害保険の年間合計を足して保険の年間合計にする
+        Assert.Equal("150000", f.ins_yearall.Text)
+        Assert.Equal(150000L, Scalar("SELECT ins_yearall FROM fam_pat_tbl WHERE family_no = 1 AND fami_pat_no = 1"))
+    End Sub
+
+    <Fact>
+    Public Sub J15_income_grids_save()
+        Exec("UPDATE fam_pat_tbl SET all_inc_yearall = 500, tax_yearall = 40 WHERE family_no = 1 AND fami_pat_no = 1")
+        Dim f = OpenForm1()
+        SelectTab(f, f.income_tab)
+
+        AssertNewRowSaved(f.all_income_datalist, 0, "給与", "all_income_tbl", "all_in_type_no")
+        AssertNewRowSaved(f.oth_income_datalist, 0, "原稿料", "oth_income_tbl", "oth_in_type_no")
+        AssertNewRowSaved(f.re_interd_datalist, 2, "60", "re_interd_tbl", "start_age")
+        AssertNewRowSaved(f.tmp_income_datalist, 3, "1500", "tmp_imcome_tbl", "disp_income")
+        AssertNewRowSaved(f.ano_income_datalist, 2, "65", "ano_imcome_tbl", "start_age")
+        AssertNewRowSaved(f.soc_ins_datalist, 1, "60", "soc_ins_tbl", "soc_ins_val")
+        AssertNewRowSaved(f.tax_datalist, 1, "40", "tax_tbl", "tax_val")
+
+        '収入を保存すると、各表の年間合計を足して収入の年間合計にする
+        Assert.Equal("540", f.income_tab_yearall.Text)
+        Assert.Equal(540L, Scalar("SELECT disp_inc_yearall FROM fam_pat_tbl WHERE family_no = 1 AND fami_pat_no = 1"))
+    End Sub
+
+    <Fact>
+    Public Sub J16_living_expense_boxes_save()
+        Dim f = OpenForm1()
+        SelectTab(f, f.pay_tab)
+
+        f.Food_budgetTextBox.Focus()
+        f.Food_budgetTextBox.Text = "60"
+        RaiseValidated(f.Food_budgetTextBox)
+        f.Medical_costTextBox.Focus()
+        f.Medical_costTextBox.Text = "12"
+        RaiseValidated(f.Medical_costTextBox)
+
+        Assert.Equal(60L, Scalar("SELECT food_budget FROM payment_tbl WHERE family_no = 1 AND fami_pat_no = 1"))
+        Assert.Equal(12L, Scalar("SELECT medical_cost FROM payment_tbl WHERE family_no = 1 AND fami_pat_no = 1"))
+    End Sub
+
+    <Fact>
+    Public Sub J17_future_life_event_grids_save()
+        Dim f = OpenForm1()
+        SelectTab(f, f.future_lifeeve_tab)
+
+        AssertNewRowSaved(f.house_datalist, 1, "120", "house_tbl", "house_val")
+        AssertNewRowSaved(f.durable_goods_datalist, 1, "2030", "durable_goods_tbl", "buy_sche_time")
+        AssertNewRowSaved(f.leisure_datalist, 2, "50", "leisure_tbl", "buy_budget")
+        AssertNewRowSaved(f.second_life_datalist, 0, "65", "second_life_tbl", "yutori_start_age")
+    End Sub
+
+    <Fact>
+    Public Sub J22_future_balance_shows_the_future_totals()
+        Exec("UPDATE future_inc_tbl SET future_inc_val = 1000000 WHERE family_no = 1 AND fami_pat_no = 1 AND future_inc_no = 6")
+        Exec("UPDATE future_pay_tbl SET future_pay_val = 200000 WHERE family_no = 1 AND fami_pat_no = 1 AND future_pay_no = 3")
+        Exec("UPDATE fam_pat_tbl SET li_ins_all = 30000, da_ins_all = 20000 WHERE family_no = 1 AND fami_pat_no = 1")
+        Dim f = OpenForm1()
+
+        SelectTab(f, f.future_balance_tab)
+        Assert.Equal(1000000, CInt(f.future_income_datalist.Rows(0).Cells(1).Value))
+        Assert.Equal("1000000", f.future_income_all.Text)
+        Assert.Equal("250000", f.future_payment_all.Text)
+        '画面上の「生きてるプランの総収入・総支出」にも出る
+        Assert.Equal("1000000", f.lifeplan_income_text.Text)
+        Assert.Equal("250000", f.lifeplan_pay_text.Text)
+        Assert.Equal(250000L, Scalar("SELECT all_pay FROM fam_pat_tbl WHERE family_no = 1 AND fami_pat_no = 1"))
+    End Sub
+
+    <Fact>
+    Public Sub J36_back_to_the_pattern_list_and_quit()
+        Dim f2 = App.MyProject.Forms.Form2
+        f2.Show()
+        Application.DoEvents()
+        f2.Visible = False
+        Dim f = OpenForm1()
+
+        f.back_menu_btn.PerformClick()
+        Application.DoEvents()
+        Assert.True(f.IsDisposed)
+        Assert.True(f2.Visible)
+
+        '開き直して、メニューの「閉じる」で終わる
+        f = OpenForm1()
+        f.閉じるToolStripMenuItem.PerformClick()
+        Application.DoEvents()
+        Assert.False(f.Visible)
+        Assert.False(f2.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub J37_entering_a_group_shows_its_help()
+        Dim f = OpenForm1()
+        SelectTab(f, f.financial_assets_tab)
+
+        f.loan_datalist.Focus()
+        Application.DoEvents()
+        Assert.Equal("ローンヘルプ　金額は「万円」で入力してください。", f.help_label.Text)
+        f.financal_asset_datalist.Focus()
+        Application.DoEvents()
+        Assert.Equal("金融資産ヘルプ　金額は「万円」で入力してください。", f.help_label.Text)
+    End Sub
+
+End Class
