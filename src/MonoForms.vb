@@ -43,9 +43,18 @@ Module MonoForms
                 '追加用の行に入った時、Mono は DefaultValuesNeeded を起こさず、行を二つ足して先の空の行を確定してしまう。
                 '.NET と同じく入った行に既定値を入れ、空のまま確定した行は保存しない（次の読込で消える）
                 Dim blank As New HashSet(Of DataRow)
+                Dim newRowColumn As Integer = -1
+                AddHandler grid.CellEnter, Sub(sender As Object, e As DataGridViewCellEventArgs) If newRowColumn < 0 AndAlso e.RowIndex = grid.NewRowIndex Then newRowColumn = e.ColumnIndex
                 AddHandler grid.UserAddedRow,
                     Sub(sender As Object, e As DataGridViewRowEventArgs)
                         If grid.CurrentRow Is Nothing Then Exit Sub
+                        '入った列ではなく先頭の列が選ばれるので、入った列に戻す
+                        If newRowColumn >= 0 AndAlso form.IsHandleCreated Then form.BeginInvoke(New MethodInvoker(
+                            Sub()
+                                If newRowColumn >= 0 AndAlso grid.CurrentCell IsNot Nothing AndAlso grid.CurrentCell.ColumnIndex <> newRowColumn AndAlso
+                                    grid.CurrentCell.RowIndex <> grid.NewRowIndex Then grid.CurrentCell = grid(newRowColumn, grid.CurrentCell.RowIndex)
+                                newRowColumn = -1
+                            End Sub))
                         defaultValuesNeeded.Invoke(grid, New Object() {New DataGridViewRowEventArgs(grid.CurrentRow)})
                         Dim current As DataRowView = TryCast(grid.CurrentRow.DataBoundItem, DataRowView)
                         For Each v As DataRowView In bs.List.OfType(Of DataRowView).ToList()
