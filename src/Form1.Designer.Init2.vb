@@ -35,7 +35,6 @@ Partial Class Form1
         Me.main_program_tabcontrol.Controls.Add(Me.maininc_child_lifeeve_tab)
         Me.main_program_tabcontrol.Controls.Add(Me.subinc_future_lifeeve_tab)
         Me.main_program_tabcontrol.Controls.Add(Me.subinc_child_lifeeve_tab)
-        Me.main_program_tabcontrol.Multiline = True
         Me.main_program_tabcontrol.Dock = System.Windows.Forms.DockStyle.Fill
         Me.main_program_tabcontrol.Name = "main_program_tabcontrol"
         Me.main_program_tabcontrol.TabIndex = 0
