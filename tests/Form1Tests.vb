@@ -27,4 +27,25 @@ Public Class Form1Tests
         End Try
     End Sub
 
+    ''' <summary>Load も、もしもの時のコンボのマスタ（DataSet1）と emergency_pat_tbl を読み込む。</summary>
+    <Fact>
+    Public Sub Load_fills_the_scenario_masters_and_totals()
+        FreshDb()
+        AutoCloseMessages()
+        Dim f As New Form1()
+        Try
+            f.plan_sel_family_no.Text = "1"
+            f.sel_fami_pat_no.Text = "1"
+            f.Show()
+            Application.DoEvents()
+
+            Assert.NotEqual(0, f.maineme_durable_goods_chg_combo.Items.Count)
+            Assert.NotEqual(0, f.subinc_arrd_found_c2_combo.Items.Count)
+            Assert.Equal(1, f.EmergencypattblBindingSource.Count)
+            Assert.Equal("0", f.maineme_house_all.Text)
+        Finally
+            f.Dispose()
+        End Try
+    End Sub
+
 End Class
