@@ -90,6 +90,7 @@ Partial Class Form1
     Friend WithEvents subeme_durable_goods_chg_label As System.Windows.Forms.Label
     Friend WithEvents subeme_leisure_chg_label As System.Windows.Forms.Label
     Friend WithEvents subeme_second_life_chg_label As System.Windows.Forms.Label
+    Friend WithEvents pro_base_date3_label As System.Windows.Forms.Label
     Friend WithEvents loan_allyear_label As System.Windows.Forms.Label
     Friend WithEvents eme_loan_label As System.Windows.Forms.Label
     Friend WithEvents Food_budget_label As System.Windows.Forms.Label

@@ -55,10 +55,11 @@ Partial Class Form1
         '
         Me.pro_base_panel.Controls.Add(Me.pro_base_date_label)
         Me.pro_base_panel.Controls.Add(Me.pro_base_date2)
+        Me.pro_base_panel.Controls.Add(Me.pro_base_date3_label)
         Me.pro_base_panel.Controls.Add(Me.pro_base_date3)
         Me.pro_base_panel.Location = New System.Drawing.Point(3, 3)
         Me.pro_base_panel.Name = "pro_base_panel"
-        Me.pro_base_panel.Size = New System.Drawing.Size(238, 29)
+        Me.pro_base_panel.Size = New System.Drawing.Size(302, 29)
         Me.pro_base_panel.TabIndex = 0
         '
         'pro_base_date_label
@@ -79,14 +80,23 @@ Partial Class Form1
         Me.pro_base_date2.Size = New System.Drawing.Size(90, 19)
         Me.pro_base_date2.TabIndex = 1
         '
+        'pro_base_date3_label
+        '
+        Me.pro_base_date3_label.AutoSize = True
+        Me.pro_base_date3_label.Location = New System.Drawing.Point(139, 7)
+        Me.pro_base_date3_label.Name = "pro_base_date3_label"
+        Me.pro_base_date3_label.Size = New System.Drawing.Size(62, 12)
+        Me.pro_base_date3_label.TabIndex = 2
+        Me.pro_base_date3_label.Text = "最終更新日"
+        '
         'pro_base_date3
         '
         Me.pro_base_date3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Fampattblf1BindingSource, "update_date", True))
-        Me.pro_base_date3.Location = New System.Drawing.Point(139, 3)
+        Me.pro_base_date3.Location = New System.Drawing.Point(203, 3)
         Me.pro_base_date3.Name = "pro_base_date3"
         Me.pro_base_date3.ReadOnly = True
         Me.pro_base_date3.Size = New System.Drawing.Size(90, 19)
-        Me.pro_base_date3.TabIndex = 2
+        Me.pro_base_date3.TabIndex = 3
         '
         'profile_panel
         '
@@ -9289,15 +9299,6 @@ Partial Class Form1
         Me.maineme_chi_edu_mid_school_label2.Size = New System.Drawing.Size(100, 12)
         Me.maineme_chi_edu_mid_school_label2.TabIndex = 12
         Me.maineme_chi_edu_mid_school_label2.Text = "中学校"
-        '
-        'maineme_chi_edu_ele_school_label2
-        '
-        Me.maineme_chi_edu_ele_school_label2.AutoSize = True
-        Me.maineme_chi_edu_ele_school_label2.Location = New System.Drawing.Point(180, 3)
-        Me.maineme_chi_edu_ele_school_label2.Name = "maineme_chi_edu_ele_school_label2"
-        Me.maineme_chi_edu_ele_school_label2.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_ele_school_label2.TabIndex = 13
-        Me.maineme_chi_edu_ele_school_label2.Text = "小学校"
     End Sub
 
 End Class

@@ -7,6 +7,15 @@ Partial Class Form1
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponentPart3()
         '
+        'maineme_chi_edu_ele_school_label2
+        '
+        Me.maineme_chi_edu_ele_school_label2.AutoSize = True
+        Me.maineme_chi_edu_ele_school_label2.Location = New System.Drawing.Point(180, 3)
+        Me.maineme_chi_edu_ele_school_label2.Name = "maineme_chi_edu_ele_school_label2"
+        Me.maineme_chi_edu_ele_school_label2.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_ele_school_label2.TabIndex = 13
+        Me.maineme_chi_edu_ele_school_label2.Text = "小学校"
+        '
         'maineme_chi_edu_kind_school_label2
         '
         Me.maineme_chi_edu_kind_school_label2.AutoSize = True
@@ -9290,15 +9299,6 @@ Partial Class Form1
         Me.maininc_arrd_found_c1_aft.Name = "maininc_arrd_found_c1_aft"
         Me.maininc_arrd_found_c1_aft.Size = New System.Drawing.Size(90, 19)
         Me.maininc_arrd_found_c1_aft.TabIndex = 5
-        '
-        'maininc_arrd_found_c1_all_panel
-        '
-        Me.maininc_arrd_found_c1_all_panel.Controls.Add(Me.maininc_arrd_found_c1_all_label)
-        Me.maininc_arrd_found_c1_all_panel.Controls.Add(Me.maininc_arrd_found_c1_all)
-        Me.maininc_arrd_found_c1_all_panel.Location = New System.Drawing.Point(479, 18)
-        Me.maininc_arrd_found_c1_all_panel.Name = "maininc_arrd_found_c1_all_panel"
-        Me.maininc_arrd_found_c1_all_panel.Size = New System.Drawing.Size(250, 29)
-        Me.maininc_arrd_found_c1_all_panel.TabIndex = 6
     End Sub
 
 End Class

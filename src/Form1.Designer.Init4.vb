@@ -7,6 +7,15 @@ Partial Class Form1
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponentPart4()
         '
+        'maininc_arrd_found_c1_all_panel
+        '
+        Me.maininc_arrd_found_c1_all_panel.Controls.Add(Me.maininc_arrd_found_c1_all_label)
+        Me.maininc_arrd_found_c1_all_panel.Controls.Add(Me.maininc_arrd_found_c1_all)
+        Me.maininc_arrd_found_c1_all_panel.Location = New System.Drawing.Point(479, 18)
+        Me.maininc_arrd_found_c1_all_panel.Name = "maininc_arrd_found_c1_all_panel"
+        Me.maininc_arrd_found_c1_all_panel.Size = New System.Drawing.Size(250, 29)
+        Me.maininc_arrd_found_c1_all_panel.TabIndex = 6
+        '
         'maininc_arrd_found_c1_all_label
         '
         Me.maininc_arrd_found_c1_all_label.AutoSize = True
@@ -5110,12 +5119,11 @@ Partial Class Form1
         'subinc_arrd_found_c1_group
         '
         Me.subinc_arrd_found_c1_group.Controls.Add(Me.subinc_arrd_found_c1_chk)
-        Me.subinc_arrd_found_c1_group.Controls.Add(Me.subinc_arrd_found_c1_label)
         Me.subinc_arrd_found_c1_group.Controls.Add(Me.subinc_arrd_found_c1_combo)
-        Me.subinc_arrd_found_c1_group.Controls.Add(Me.subinc_arrd_found_c1_aft_label)
-        Me.subinc_arrd_found_c1_group.Controls.Add(Me.subinc_arrd_found_c1_aft)
         Me.subinc_arrd_found_c1_group.Controls.Add(Me.subinc_arrd_found_c1_bef_label)
         Me.subinc_arrd_found_c1_group.Controls.Add(Me.subinc_arrd_found_c1_bef)
+        Me.subinc_arrd_found_c1_group.Controls.Add(Me.subinc_arrd_found_c1_aft_label)
+        Me.subinc_arrd_found_c1_group.Controls.Add(Me.subinc_arrd_found_c1_aft)
         Me.subinc_arrd_found_c1_group.Controls.Add(Me.subinc_arrd_found_c1_all_panel)
         Me.subinc_arrd_found_c1_group.Location = New System.Drawing.Point(3, 3)
         Me.subinc_arrd_found_c1_group.Name = "subinc_arrd_found_c1_group"
@@ -5135,77 +5143,78 @@ Partial Class Form1
         Me.subinc_arrd_found_c1_chk.Text = "該当なし"
         Me.subinc_arrd_found_c1_chk.UseVisualStyleBackColor = True
         '
-        'subinc_arrd_found_c1_label
-        '
-        Me.subinc_arrd_found_c1_label.AutoSize = True
-        Me.subinc_arrd_found_c1_label.Location = New System.Drawing.Point(77, 22)
-        Me.subinc_arrd_found_c1_label.Name = "subinc_arrd_found_c1_label"
-        Me.subinc_arrd_found_c1_label.Size = New System.Drawing.Size(26, 12)
-        Me.subinc_arrd_found_c1_label.TabIndex = 1
-        Me.subinc_arrd_found_c1_label.Text = "合計"
-        '
         'subinc_arrd_found_c1_combo
         '
         Me.subinc_arrd_found_c1_combo.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Arrdfoundtbl3BindingSource, "care_exist1", True))
         Me.subinc_arrd_found_c1_combo.DataSource = Me.Preparamst6BindingSource
         Me.subinc_arrd_found_c1_combo.DisplayMember = "prepara_name"
         Me.subinc_arrd_found_c1_combo.FormattingEnabled = True
-        Me.subinc_arrd_found_c1_combo.Location = New System.Drawing.Point(105, 18)
+        Me.subinc_arrd_found_c1_combo.Location = New System.Drawing.Point(77, 18)
         Me.subinc_arrd_found_c1_combo.Name = "subinc_arrd_found_c1_combo"
         Me.subinc_arrd_found_c1_combo.Size = New System.Drawing.Size(100, 20)
-        Me.subinc_arrd_found_c1_combo.TabIndex = 2
+        Me.subinc_arrd_found_c1_combo.TabIndex = 1
         Me.subinc_arrd_found_c1_combo.ValueMember = "prepara_name"
-        '
-        'subinc_arrd_found_c1_aft_label
-        '
-        Me.subinc_arrd_found_c1_aft_label.AutoSize = True
-        Me.subinc_arrd_found_c1_aft_label.Location = New System.Drawing.Point(211, 22)
-        Me.subinc_arrd_found_c1_aft_label.Name = "subinc_arrd_found_c1_aft_label"
-        Me.subinc_arrd_found_c1_aft_label.Size = New System.Drawing.Size(50, 12)
-        Me.subinc_arrd_found_c1_aft_label.TabIndex = 3
-        Me.subinc_arrd_found_c1_aft_label.Text = "65歳以上"
-        '
-        'subinc_arrd_found_c1_aft
-        '
-        Me.subinc_arrd_found_c1_aft.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Arrdfoundtbl3BindingSource, "care_o65_val", True))
-        Me.subinc_arrd_found_c1_aft.Location = New System.Drawing.Point(263, 18)
-        Me.subinc_arrd_found_c1_aft.Name = "subinc_arrd_found_c1_aft"
-        Me.subinc_arrd_found_c1_aft.Size = New System.Drawing.Size(90, 19)
-        Me.subinc_arrd_found_c1_aft.TabIndex = 4
         '
         'subinc_arrd_found_c1_bef_label
         '
         Me.subinc_arrd_found_c1_bef_label.AutoSize = True
-        Me.subinc_arrd_found_c1_bef_label.Location = New System.Drawing.Point(359, 22)
+        Me.subinc_arrd_found_c1_bef_label.Location = New System.Drawing.Point(183, 22)
         Me.subinc_arrd_found_c1_bef_label.Name = "subinc_arrd_found_c1_bef_label"
         Me.subinc_arrd_found_c1_bef_label.Size = New System.Drawing.Size(50, 12)
-        Me.subinc_arrd_found_c1_bef_label.TabIndex = 5
+        Me.subinc_arrd_found_c1_bef_label.TabIndex = 2
         Me.subinc_arrd_found_c1_bef_label.Text = "65歳未満"
         '
         'subinc_arrd_found_c1_bef
         '
         Me.subinc_arrd_found_c1_bef.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Arrdfoundtbl3BindingSource, "care_u65_val", True))
-        Me.subinc_arrd_found_c1_bef.Location = New System.Drawing.Point(411, 18)
+        Me.subinc_arrd_found_c1_bef.Location = New System.Drawing.Point(235, 18)
         Me.subinc_arrd_found_c1_bef.Name = "subinc_arrd_found_c1_bef"
         Me.subinc_arrd_found_c1_bef.Size = New System.Drawing.Size(90, 19)
-        Me.subinc_arrd_found_c1_bef.TabIndex = 6
+        Me.subinc_arrd_found_c1_bef.TabIndex = 3
+        '
+        'subinc_arrd_found_c1_aft_label
+        '
+        Me.subinc_arrd_found_c1_aft_label.AutoSize = True
+        Me.subinc_arrd_found_c1_aft_label.Location = New System.Drawing.Point(331, 22)
+        Me.subinc_arrd_found_c1_aft_label.Name = "subinc_arrd_found_c1_aft_label"
+        Me.subinc_arrd_found_c1_aft_label.Size = New System.Drawing.Size(50, 12)
+        Me.subinc_arrd_found_c1_aft_label.TabIndex = 4
+        Me.subinc_arrd_found_c1_aft_label.Text = "65歳以上"
+        '
+        'subinc_arrd_found_c1_aft
+        '
+        Me.subinc_arrd_found_c1_aft.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Arrdfoundtbl3BindingSource, "care_o65_val", True))
+        Me.subinc_arrd_found_c1_aft.Location = New System.Drawing.Point(383, 18)
+        Me.subinc_arrd_found_c1_aft.Name = "subinc_arrd_found_c1_aft"
+        Me.subinc_arrd_found_c1_aft.Size = New System.Drawing.Size(90, 19)
+        Me.subinc_arrd_found_c1_aft.TabIndex = 5
         '
         'subinc_arrd_found_c1_all_panel
         '
+        Me.subinc_arrd_found_c1_all_panel.Controls.Add(Me.subinc_arrd_found_c1_label)
         Me.subinc_arrd_found_c1_all_panel.Controls.Add(Me.subinc_arrd_found_c1_all)
-        Me.subinc_arrd_found_c1_all_panel.Location = New System.Drawing.Point(507, 18)
+        Me.subinc_arrd_found_c1_all_panel.Location = New System.Drawing.Point(479, 18)
         Me.subinc_arrd_found_c1_all_panel.Name = "subinc_arrd_found_c1_all_panel"
-        Me.subinc_arrd_found_c1_all_panel.Size = New System.Drawing.Size(102, 29)
-        Me.subinc_arrd_found_c1_all_panel.TabIndex = 7
+        Me.subinc_arrd_found_c1_all_panel.Size = New System.Drawing.Size(130, 29)
+        Me.subinc_arrd_found_c1_all_panel.TabIndex = 6
+        '
+        'subinc_arrd_found_c1_label
+        '
+        Me.subinc_arrd_found_c1_label.AutoSize = True
+        Me.subinc_arrd_found_c1_label.Location = New System.Drawing.Point(3, 7)
+        Me.subinc_arrd_found_c1_label.Name = "subinc_arrd_found_c1_label"
+        Me.subinc_arrd_found_c1_label.Size = New System.Drawing.Size(26, 12)
+        Me.subinc_arrd_found_c1_label.TabIndex = 0
+        Me.subinc_arrd_found_c1_label.Text = "合計"
         '
         'subinc_arrd_found_c1_all
         '
         Me.subinc_arrd_found_c1_all.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Arrdfoundtbl3BindingSource, "care_val1", True))
-        Me.subinc_arrd_found_c1_all.Location = New System.Drawing.Point(3, 3)
+        Me.subinc_arrd_found_c1_all.Location = New System.Drawing.Point(31, 3)
         Me.subinc_arrd_found_c1_all.Name = "subinc_arrd_found_c1_all"
         Me.subinc_arrd_found_c1_all.ReadOnly = True
         Me.subinc_arrd_found_c1_all.Size = New System.Drawing.Size(90, 19)
-        Me.subinc_arrd_found_c1_all.TabIndex = 0
+        Me.subinc_arrd_found_c1_all.TabIndex = 1
         '
         'subinc_arrd_found_c2_panel
         '
@@ -9296,15 +9305,6 @@ Partial Class Form1
         Me.subinc_child_edu_all_text.ReadOnly = True
         Me.subinc_child_edu_all_text.Size = New System.Drawing.Size(90, 19)
         Me.subinc_child_edu_all_text.TabIndex = 1
-        '
-        'subinc_child_mar_panel
-        '
-        Me.subinc_child_mar_panel.Controls.Add(Me.subinc_child_mar_group)
-        Me.subinc_child_mar_panel.Dock = System.Windows.Forms.DockStyle.Top
-        Me.subinc_child_mar_panel.Location = New System.Drawing.Point(3, 1118)
-        Me.subinc_child_mar_panel.Name = "subinc_child_mar_panel"
-        Me.subinc_child_mar_panel.Size = New System.Drawing.Size(969, 221)
-        Me.subinc_child_mar_panel.TabIndex = 1
     End Sub
 
 End Class

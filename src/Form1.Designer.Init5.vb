@@ -7,6 +7,15 @@ Partial Class Form1
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponentPart5()
         '
+        'subinc_child_mar_panel
+        '
+        Me.subinc_child_mar_panel.Controls.Add(Me.subinc_child_mar_group)
+        Me.subinc_child_mar_panel.Dock = System.Windows.Forms.DockStyle.Top
+        Me.subinc_child_mar_panel.Location = New System.Drawing.Point(3, 1118)
+        Me.subinc_child_mar_panel.Name = "subinc_child_mar_panel"
+        Me.subinc_child_mar_panel.Size = New System.Drawing.Size(969, 221)
+        Me.subinc_child_mar_panel.TabIndex = 1
+        '
         'subinc_child_mar_group
         '
         Me.subinc_child_mar_group.Controls.Add(Me.subinc_child_mar_chk)
