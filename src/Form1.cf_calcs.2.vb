@@ -23,7 +23,7 @@ Partial Public Class Form1
                 cf_db.insert_fi(dt, cf_val(r, "fin_asset_no"), y, bal, interest, 1)
             Next
         Next
-        Fin_assetyear_tblTableAdapter.Update(dt.Select())
+        cf_save(Fin_assetyear_tblTableAdapter, dt)
     End Sub
 
     ''' <summary>
@@ -37,7 +37,7 @@ Partial Public Class Form1
                 cf_db.insert_lo(dt, cf_val(r, "loan_no"), cf_str(r, "loan_mno"), kv.Key, kv.Value)
             Next
         Next
-        Loanyear_tblTableAdapter.Update(dt.Select())
+        cf_save(Loanyear_tblTableAdapter, dt)
     End Sub
 
     ''' <summary>
@@ -83,7 +83,7 @@ Partial Public Class Form1
                 cf_db.insert_li(dt, cf_val(r, "life_ins_no"), cf_str(r, "insure_fs_no"), kv.Key, kv.Value)
             Next
         Next
-        Life_insyear_tblTableAdapter.Update(dt.Select())
+        cf_save(Life_insyear_tblTableAdapter, dt)
     End Sub
 
     ''' <summary>
@@ -97,7 +97,7 @@ Partial Public Class Form1
                 cf_db.insert_da(dt, cf_val(r, "damage_ins_no"), cf_str(r, "insure_fs_no"), kv.Key, kv.Value)
             Next
         Next
-        Damage_insyear_tblTableAdapter.Update(dt.Select())
+        cf_save(Damage_insyear_tblTableAdapter, dt)
     End Sub
 
     '保険料：cont_year から cont_year + payment_period - 1 年まで（基準年から）、毎年 annual_premium
@@ -130,7 +130,7 @@ Partial Public Class Form1
                 Next
             End If
         Next
-        All_incomeyear_tblTableAdapter.Update(dt.Select())
+        cf_save(All_incomeyear_tblTableAdapter, dt)
     End Sub
 
     ''' <summary>
@@ -155,7 +155,7 @@ Partial Public Class Form1
                 Next
             End If
         Next
-        Oth_incomeyear_tblTableAdapter.Update(dt.Select())
+        cf_save(Oth_incomeyear_tblTableAdapter, dt)
     End Sub
 
     ''' <summary>
@@ -172,7 +172,7 @@ Partial Public Class Form1
                 Next
             End If
         Next
-        Re_interdyear_tblTableAdapter.Update(dt.Select())
+        cf_save(Re_interdyear_tblTableAdapter, dt)
     End Sub
 
     ''' <summary>
@@ -189,7 +189,7 @@ Partial Public Class Form1
                 Next
             End If
         Next
-        Tmp_imcomeyear_tblTableAdapter.Update(dt.Select())
+        cf_save(Tmp_imcomeyear_tblTableAdapter, dt)
     End Sub
 
     ''' <summary>
@@ -206,7 +206,7 @@ Partial Public Class Form1
                 Next
             End If
         Next
-        Ano_imcomeyear_tblTableAdapter.Update(dt.Select())
+        cf_save(Ano_imcomeyear_tblTableAdapter, dt)
     End Sub
 
     ''' <summary>
@@ -223,7 +223,7 @@ Partial Public Class Form1
                 Next
             End If
         Next
-        Soc_insyear_tblTableAdapter.Update(dt.Select())
+        cf_save(Soc_insyear_tblTableAdapter, dt)
     End Sub
 
     ''' <summary>
@@ -240,7 +240,7 @@ Partial Public Class Form1
                 Next
             End If
         Next
-        Taxyear_tblTableAdapter.Update(dt.Select())
+        cf_save(Taxyear_tblTableAdapter, dt)
     End Sub
 
     ''' <summary>
@@ -259,7 +259,7 @@ Partial Public Class Form1
                 Next
             End If
         Next
-        Paymentyear_tblTableAdapter.Update(dt.Select())
+        cf_save(Paymentyear_tblTableAdapter, dt)
     End Sub
 
 #End Region

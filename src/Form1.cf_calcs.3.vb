@@ -98,7 +98,7 @@ Partial Public Class Form1
                 End If
             Next
         Next
-        Surpen_faiyear_tblTableAdapter.Update(dt.Select())
+        cf_save(Surpen_faiyear_tblTableAdapter, dt)
     End Sub
 
     '年 y に18歳以下（0歳から18歳になる年まで）の子の数
@@ -143,8 +143,8 @@ Partial Public Class Form1
                 cf_db.insert_busc(dt_c, n, fs, cf_base + i, cf_val(r, "bedrid_yea_val"), val_all)
             Next
         Next
-        Bus_bene_dyear_tblTableAdapter.Update(dt_d.Select())
-        Bus_bene_cyear_tblTableAdapter.Update(dt_c.Select())
+        cf_save(Bus_bene_dyear_tblTableAdapter, dt_d)
+        cf_save(Bus_bene_cyear_tblTableAdapter, dt_c)
     End Sub
 
     ''' <summary>
@@ -165,7 +165,7 @@ Partial Public Class Form1
                 Next
             End If
         Next
-        Eme_re_interdyear_tblTableAdapter.Update(dt.Select())
+        cf_save(Eme_re_interdyear_tblTableAdapter, dt)
     End Sub
 
     ''' <summary>
@@ -185,7 +185,7 @@ Partial Public Class Form1
                 Next
             End If
         Next
-        Eme_tmp_incomeyear_tblTableAdapter.Update(dt.Select())
+        cf_save(Eme_tmp_incomeyear_tblTableAdapter, dt)
     End Sub
 
     ''' <summary>
@@ -205,7 +205,7 @@ Partial Public Class Form1
                 Next
             End If
         Next
-        Eme_ano_incomeyear_tblTableAdapter.Update(dt.Select())
+        cf_save(Eme_ano_incomeyear_tblTableAdapter, dt)
     End Sub
 
     ''' <summary>
@@ -225,7 +225,7 @@ Partial Public Class Form1
                 Next
             End If
         Next
-        Eme_soc_insyear_tblTableAdapter.Update(dt.Select())
+        cf_save(Eme_soc_insyear_tblTableAdapter, dt)
     End Sub
 
     ''' <summary>
@@ -245,7 +245,7 @@ Partial Public Class Form1
                 Next
             End If
         Next
-        Eme_taxyear_tblTableAdapter.Update(dt.Select())
+        cf_save(Eme_taxyear_tblTableAdapter, dt)
     End Sub
 
     ''' <summary>
@@ -263,7 +263,7 @@ Partial Public Class Form1
                 End If
             Next
         Next
-        Eme_loanyear_tblTableAdapter.Update(dt.Select())
+        cf_save(Eme_loanyear_tblTableAdapter, dt)
     End Sub
 
     ''' <summary>
@@ -281,7 +281,7 @@ Partial Public Class Form1
                 End If
             Next
         Next
-        Eme_damage_insyear_tblTableAdapter.Update(dt.Select())
+        cf_save(Eme_damage_insyear_tblTableAdapter, dt)
     End Sub
 
     ''' <summary>
@@ -303,7 +303,7 @@ Partial Public Class Form1
                 End If
             Next
         Next
-        Eme_life_insyear_tblTableAdapter.Update(dt.Select())
+        cf_save(Eme_life_insyear_tblTableAdapter, dt)
     End Sub
 
 #End Region

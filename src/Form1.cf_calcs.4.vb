@@ -78,7 +78,7 @@ Partial Public Class Form1
                         ElseIf cf_str(r, "house_rep_mno") = "元利均等" Then
                             loan_val = Pmt(rate, pay_year, -loan, 0, DueDate.EndOfPeriod)
                         End If
-                        If k > 0 And Not IsDBNull(r("mortgage_rem_rate")) Then
+                        If k > 0 AndAlso Not IsDBNull(r("mortgage_rem_rate")) Then
                             loan_val = cf_val(r, "mortgage_rem_rate") * loan_val / 100
                         End If
                     End If
@@ -96,9 +96,9 @@ Partial Public Class Form1
         Next
 
         If k = 0 Then
-            Houseyear_tblTableAdapter.Update(dt.Select())
+            cf_save(Houseyear_tblTableAdapter, dt)
         Else
-            Eme_houseyear_tblTableAdapter.Update(dt.Select())
+            cf_save(Eme_houseyear_tblTableAdapter, dt)
         End If
     End Sub
 
@@ -115,7 +115,7 @@ Partial Public Class Form1
                     cf_db.insert_dur(dt, cf_val(r, "durable_goods_no"), kv.Key, kv.Value)
                 Next
             Next
-            Durable_goodsyear_tblTableAdapter.Update(dt.Select())
+            cf_save(Durable_goodsyear_tblTableAdapter, dt)
         Else
             cf_del("eme_durable_goodsyear_tbl", "emergency_no", k)
             Dim dt As New moneyDataSet.eme_durable_goodsyear_tblDataTable
@@ -124,7 +124,7 @@ Partial Public Class Form1
                     cf_db.insert_edur(dt, cf_val(r, "durable_goods_no"), kv.Key, kv.Value, k)
                 Next
             Next
-            Eme_durable_goodsyear_tblTableAdapter.Update(dt.Select())
+            cf_save(Eme_durable_goodsyear_tblTableAdapter, dt)
         End If
     End Sub
 
@@ -141,7 +141,7 @@ Partial Public Class Form1
                     cf_db.insert_lei(dt, cf_val(r, "leisure_no"), kv.Key, kv.Value)
                 Next
             Next
-            Leisureyear_tblTableAdapter.Update(dt.Select())
+            cf_save(Leisureyear_tblTableAdapter, dt)
         Else
             cf_del("eme_leisureyear_tbl", "emergency_pat_no", k)
             Dim dt As New moneyDataSet.eme_leisureyear_tblDataTable
@@ -150,7 +150,7 @@ Partial Public Class Form1
                     cf_db.insert_elei(dt, cf_val(r, "leisure_no"), kv.Key, kv.Value, k)
                 Next
             Next
-            Eme_leisureyear_tblTableAdapter.Update(dt.Select())
+            cf_save(Eme_leisureyear_tblTableAdapter, dt)
         End If
     End Sub
 
@@ -211,9 +211,9 @@ Partial Public Class Form1
             Next
         Next
         If k = 0 Then
-            Second_lifyear_tblTableAdapter.Update(dt.Select())
+            cf_save(Second_lifyear_tblTableAdapter, dt)
         Else
-            Eme_second_lifeyear_tblTableAdapter.Update(dt.Select())
+            cf_save(Eme_second_lifeyear_tblTableAdapter, dt)
         End If
     End Sub
 
@@ -267,9 +267,9 @@ Partial Public Class Form1
             Next
         Next
         If k = 0 Then
-            Child_eduyear_tblTableAdapter.Update(dt.Select())
+            cf_save(Child_eduyear_tblTableAdapter, dt)
         Else
-            Eme_child_eduyear_tblTableAdapter.Update(dt.Select())
+            cf_save(Eme_child_eduyear_tblTableAdapter, dt)
         End If
     End Sub
 
@@ -301,9 +301,9 @@ Partial Public Class Form1
             End If
         Next
         If k = 0 Then
-            Child_maryear_tblTableAdapter.Update(dt.Select())
+            cf_save(Child_maryear_tblTableAdapter, dt)
         Else
-            Eme_child_maryear_tblTableAdapter.Update(dt.Select())
+            cf_save(Eme_child_maryear_tblTableAdapter, dt)
         End If
     End Sub
 
@@ -322,7 +322,7 @@ Partial Public Class Form1
                 cf_db.insert_darrd(dt, y, cf_up(cf_val(r, "death_arr_fund_val"), cf_val(cf_pay, "detha_arrd_up_per"), y), k)
             End If
         Next
-        Arrd_found_dyear_tblTableAdapter.Update(dt.Select())
+        cf_save(Arrd_found_dyear_tblTableAdapter, dt)
     End Sub
 
     ''' <summary>
@@ -350,7 +350,7 @@ Partial Public Class Form1
                 End If
             Next
         Next
-        Arrd_found_c1year_tblTableAdapter.Update(dt.Select())
+        cf_save(Arrd_found_c1year_tblTableAdapter, dt)
     End Sub
 
     ''' <summary>
@@ -364,7 +364,7 @@ Partial Public Class Form1
                 cf_db.insert_c2arrd(dt, cf_base, cf_val(r, "care_val2"), k)
             End If
         Next
-        Arrd_found_c2year_tblTableAdapter.Update(dt.Select())
+        cf_save(Arrd_found_c2year_tblTableAdapter, dt)
     End Sub
 
 #End Region

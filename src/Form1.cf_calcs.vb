@@ -183,6 +183,13 @@ Partial Public Class Form1
         End Using
     End Sub
 
+    '作った行を作った順にアダプター adapter で保存する
+    Private Sub cf_save(ByVal adapter As Object, ByVal dt As DataTable)
+        Dim rows(dt.Rows.Count - 1) As DataRow
+        dt.Rows.CopyTo(rows, 0)
+        adapter.Update(rows)
+    End Sub
+
     '列の数値（空は 0）
     Private Function cf_val(ByVal r As DataRow, ByVal col As String) As Double
         If r Is Nothing OrElse IsDBNull(r(col)) Then
