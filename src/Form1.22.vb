@@ -7,7 +7,7 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
 
-    Private Sub eme_loan_datalist_CellValidating(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellValidatingEventArgs)
+    Private Sub eme_loan_datalist_CellValidating(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellValidatingEventArgs) Handles eme_loan_datalist.CellValidating
         Dim dgv As DataGridView = DirectCast(sender, DataGridView)
 
 
@@ -58,7 +58,7 @@ Partial Public Class Form1
         End Select
     End Sub
 
-    Private Sub eme_life_ins_datalist_CellBeginEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellCancelEventArgs)
+    Private Sub eme_life_ins_datalist_CellBeginEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellCancelEventArgs) Handles eme_life_ins_datalist.CellBeginEdit
         ' Once the grid holds 16 or more rows, editing is refused from row index 15 on, which
         ' keeps the list to 15 entries (indexes 0 to 14).
         If eme_life_ins_datalist.RowCount >= 16 And e.RowIndex >= 15 Then
@@ -67,7 +67,7 @@ Partial Public Class Form1
             Exit Sub
         End If
     End Sub
-    Private Sub eme_life_ins_datalist_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub eme_life_ins_datalist_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles eme_life_ins_datalist.CellEndEdit
 
         ' The pending edit is pushed into the dataset first, or UpdateAll would save the row
         ' without the value just typed. The Fill afterwards reloads the saved rows.
@@ -81,7 +81,7 @@ Partial Public Class Form1
         Dim dgv As DataGridView = DirectCast(sender, DataGridView)
         Dim age As Integer
 
-        If dgv.Columns(e.ColumnIndex).Name = "emelifeins_contyear_colum" Or dgv.Columns(e.ColumnIndex).Name = "emelife_ins_insure_colum" Then
+        If dgv.Columns(e.ColumnIndex).Name = "emelifeins_contyear_colum" Or dgv.Columns(e.ColumnIndex).Name = "emelifeins_insurefsno_colum" Then
             ' The age is only worked out when both the column 3 and the column 6 cells hold
             ' values.
             If IsDBNull(dgv.Item(3, e.RowIndex).Value) = False And IsDBNull(dgv.Item(6, e.RowIndex).Value) = False Then
@@ -101,11 +101,11 @@ Partial Public Class Form1
         ' Editing any of these columns recomputes both totals from every saved row, not just the
         ' edited one.
         If dgv.Columns(e.ColumnIndex).Name = "emelifeins_annualpremium_colum" Or _
-dgv.Columns(e.ColumnIndex).Name = "emelifeins_pay_period_colum" Or _
-dgv.Columns(e.ColumnIndex).Name = "emelifeins_cont_year_colum" Or _
-dgv.Columns(e.ColumnIndex).Name = "emelifeinss_selshouldselmno_colum" Or _
+dgv.Columns(e.ColumnIndex).Name = "emelifeins_paymentperiod_colum" Or _
+dgv.Columns(e.ColumnIndex).Name = "emelifeins_contyear_colum" Or _
+dgv.Columns(e.ColumnIndex).Name = "emelifeins_selshouldselmno_colum" Or _
 dgv.Columns(e.ColumnIndex).Name = "emelifeins_sposhouldselmno_colum" Or _
-dgv.Columns(e.ColumnIndex).Name = "emelifeins_selincapselmno_colum" Or _
+dgv.Columns(e.ColumnIndex).Name = "emelifeins_seleincapselmno_colum" Or _
 dgv.Columns(e.ColumnIndex).Name = "emelifeins_spoincapselmno_colum" Then
 
             dt = Fam_pat_tblTableAdapter.GetDataBy1(CInt(plan_sel_family_no.Text), CInt(sel_fami_pat_no.Text))
@@ -159,14 +159,14 @@ dgv.Columns(e.ColumnIndex).Name = "emelifeins_spoincapselmno_colum" Then
         End If
     End Sub
 
-    Private Sub eme_life_ins_datalist_DefaultValuesNeeded(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs)
+    Private Sub eme_life_ins_datalist_DefaultValuesNeeded(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles eme_life_ins_datalist.DefaultValuesNeeded
         ' New rows take the selected family and pattern numbers, so they are saved under the plan
         ' being edited.
         e.Row.Cells("emelifeins_family_no_colum").Value = plan_sel_family_no.Text
         e.Row.Cells("emelifeins_fami_pat_no_colum").Value = sel_fami_pat_no.Text
     End Sub
 
-    Private Sub eme_life_ins_datalist_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub eme_life_ins_datalist_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles eme_life_ins_datalist.CellEnter
         Dim iMode() As Integer = {7, 9, 10}
 
         obj.RSet(eme_life_ins_datalist, iMode)
@@ -206,7 +206,7 @@ dgv.Columns(e.ColumnIndex).Name = "emelifeins_spoincapselmno_colum" Then
         End Select
     End Sub
 
-    Private Sub eme_life_ins_datalist_CellValidating(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellValidatingEventArgs)
+    Private Sub eme_life_ins_datalist_CellValidating(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellValidatingEventArgs) Handles eme_life_ins_datalist.CellValidating
         Dim dgv As DataGridView = DirectCast(sender, DataGridView)
         If dgv.Columns(e.ColumnIndex).Name = "emelifeins_licompanymno_colum" AndAlso _
       TypeOf dgv.Columns(e.ColumnIndex) Is DataGridViewComboBoxColumn Then
@@ -250,7 +250,7 @@ dgv.Columns(e.ColumnIndex).Name = "emelifeins_spoincapselmno_colum" Then
             Case 14
         End Select
     End Sub
-    Private Sub eme_damage_ins_datalist_CellBeginEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellCancelEventArgs)
+    Private Sub eme_damage_ins_datalist_CellBeginEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellCancelEventArgs) Handles eme_damage_ins_datalist.CellBeginEdit
         ' Same 15-entry cap as the life insurance grid.
         If eme_damage_ins_datalist.RowCount >= 16 And e.RowIndex >= 15 Then
             System.Windows.Forms.MessageBox.Show("もしもの時の損害保険情報は15件までしか登録できません。")
@@ -259,7 +259,7 @@ dgv.Columns(e.ColumnIndex).Name = "emelifeins_spoincapselmno_colum" Then
         End If
     End Sub
 
-    Private Sub eme_damage_ins_datalist_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub eme_damage_ins_datalist_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles eme_damage_ins_datalist.CellEndEdit
         ' The pending edit is pushed into the dataset first, or UpdateAll would save the row
         ' without the value just typed.
         Me.EmedamageinstblBindingSource.EndEdit()
@@ -271,7 +271,7 @@ dgv.Columns(e.ColumnIndex).Name = "emelifeins_spoincapselmno_colum" Then
         Dim dgv As DataGridView = DirectCast(sender, DataGridView)
         Dim age As Integer
 
-        If dgv.Columns(e.ColumnIndex).Name = "emedamageins_contyear_colum" Or dgv.Columns(e.ColumnIndex).Name = "emedamage_ins_insure_colum" Then
+        If dgv.Columns(e.ColumnIndex).Name = "emedamageins_contyear_colum" Or dgv.Columns(e.ColumnIndex).Name = "emedamageins_insurefsno_colum" Then
             ' This grid takes the second value from column 5, not column 6 as the life insurance
             ' grid does.
             If IsDBNull(dgv.Item(3, e.RowIndex).Value) = False And IsDBNull(dgv.Item(5, e.RowIndex).Value) = False Then
