@@ -16,10 +16,13 @@ Module TestDb
 
     ''' <summary>開いているメッセージボックスを閉じ、その本文を集める(テスト中の MsgBox で止まらないように)。</summary>
     Public ReadOnly Messages As New List(Of String)
+    ''' <summary>はい/いいえ などの問いに答える値（既定は はい）。</summary>
+    Public Answer As DialogResult = DialogResult.Yes
     Private WithEvents closer As Timer
 
     Public Sub AutoCloseMessages()
         Messages.Clear()
+        Answer = DialogResult.Yes
         If closer Is Nothing Then
             closer = New Timer With {.Interval = 50}
             closer.Start()
@@ -29,8 +32,10 @@ Module TestDb
     Private Sub closer_Tick(sender As Object, e As EventArgs) Handles closer.Tick
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             If f.GetType().Name.Contains("MessageBox") Then
-                Messages.Add(String.Join(" ", f.Controls.Cast(Of Control).Select(Function(c) c.Text)))
-                f.Close()
+                ' Mono のメッセージボックスは本文をコントロールではなくフィールドに持つ
+                Dim text = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                Messages.Add(If(text IsNot Nothing, CStr(text.GetValue(f)), f.Text))
+                f.DialogResult = Answer
             End If
         Next
     End Sub
