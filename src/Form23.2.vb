@@ -1,8 +1,8 @@
 Partial Public Class Form23
     Inherits System.Windows.Forms.Form
 
-    Private Sub Form23_Load(sender As System.Object, e As System.EventArgs)
-
+    Private Sub Form23_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+        Adjust(Me)
     End Sub
 
     '問題の全てのチェックボタンをクリック状態にする

@@ -4,6 +4,7 @@
 '''   行を表示しない。空になった一覧に最初の行が入るまでは追加用の行を隠す。
 ''' ・ContainerControl.Validate は何もしないので、.NET と同じく、フォーカスを離れる入力欄の値をデータに書き込む
 '''   Validate を用意する（フォームの Validate から呼ぶ）。
+''' ・ShowDialog で開いた画面を Visible = False で隠しても ShowDialog が終わらず、呼び出し元が使えないままになる。
 ''' </summary>
 Module MonoForms
 
@@ -11,7 +12,14 @@ Module MonoForms
     Private ReadOnly entered As New Dictionary(Of Form, Control)
 
     Public Sub Adjust(ByVal form As Form, Optional ByVal parent As Control = Nothing)
-        If parent Is Nothing Then AddHandler form.Disposed, Sub(sender As Object, e As EventArgs) entered.Remove(form)
+        If parent Is Nothing Then
+            AddHandler form.Disposed, Sub(sender As Object, e As EventArgs) entered.Remove(form)
+            'Visible = False で隠したモーダルの画面は、.NET と同じく ShowDialog を終える
+            AddHandler form.VisibleChanged,
+                Sub(sender As Object, e As EventArgs)
+                    If Not form.Visible AndAlso form.Modal AndAlso form.DialogResult = DialogResult.None Then form.DialogResult = DialogResult.Cancel
+                End Sub
+        End If
         For Each c As Control In If(parent, form).Controls
             Dim grid As DataGridView = TryCast(c, DataGridView)
             Dim bs As BindingSource = If(grid Is Nothing, Nothing, TryCast(grid.DataSource, BindingSource))
