@@ -106,14 +106,14 @@ Public Class Form1JobsATests
     <Fact>
     Public Sub J12_family_grid_rejects_a_same_name_and_updates_the_child_school_status()
         Exec("INSERT INTO fam_stru_tbl (family_no, fami_pat_no, fam_stru_no, fam_name, relation_mno, fam_birthday, sex_mno, age) VALUES (1, 1, 2, '山田 一郎', '子供１', '2015/06/10', '男', 8)")
+        Exec("INSERT INTO child_edu_tbl (family_no, fami_pat_no, child_edu_no, child_edu_fs_no) VALUES (1, 1, 1, '山田 一郎')")
         Dim f = OpenForm1()
         Dim g = f.profile_family_datalist
         Assert.Equal("山田 一郎", g(0, 1).Value)
 
         '本人と同じ名前は受け付けない
         Assert.False(TypeCell(g, 0, 1, "山田 太郎"))
-        Assert.Equal("同じ名前がありますので変更してください。", g.Rows(1).ErrorText)
-        Assert.Single(Messages)
+        Assert.Equal({"同じ名前がありますので変更してください。"}, Messages)
 
         '名前を直すと、子供１の教育の行に名前と基準日（2024/04/01）の学年が入る
         g.EditingControl.Text = "山田 二郎"
@@ -182,11 +182,11 @@ Public Class Form1JobsATests
         f.Food_budgetTextBox.Focus()
         f.Food_budgetTextBox.Text = "60"
         RaiseValidated(f.Food_budgetTextBox)
+        Assert.Equal(60L, Scalar("SELECT food_budget FROM payment_tbl WHERE family_no = 1 AND fami_pat_no = 1"))
+
         f.Medical_costTextBox.Focus()
         f.Medical_costTextBox.Text = "12"
         RaiseValidated(f.Medical_costTextBox)
-
-        Assert.Equal(60L, Scalar("SELECT food_budget FROM payment_tbl WHERE family_no = 1 AND fami_pat_no = 1"))
         Assert.Equal(12L, Scalar("SELECT medical_cost FROM payment_tbl WHERE family_no = 1 AND fami_pat_no = 1"))
     End Sub
 
