@@ -7,6 +7,8 @@
 ''' ・ContainerControl.Validate は何もしないので、.NET と同じく、フォーカスを離れる入力欄の値をデータに書き込む
 '''   Validate を用意する（フォームの Validate から呼ぶ）。
 ''' ・ShowDialog で開いた画面を Visible = False で隠しても ShowDialog が終わらず、呼び出し元が使えないままになる。
+'''   ShowDialog の間に表示した呼び出し元は、画面を閉じた後も使えないままになる。ShowDialog の画面から Application.Exit
+'''   で終えると、呼び出し元のメッセージループが終わらない。
 ''' </summary>
 Module MonoForms
 
@@ -25,6 +27,32 @@ Module MonoForms
             AddHandler form.VisibleChanged,
                 Sub(sender As Object, e As EventArgs)
                     If Not form.Visible AndAlso form.Modal AndAlso form.DialogResult = DialogResult.None Then form.DialogResult = DialogResult.Cancel
+                End Sub
+            'モーダルの画面を閉じる前に表示した呼び出し元（Form1 の「リストに戻る」の Form2）は、閉じた後も使えないままになる。
+            '.NET と同じく、閉じた後、モーダルの画面が残っていなければ、表示している画面を使えるようにする
+            AddHandler form.Disposed,
+                Sub(sender As Object, e As EventArgs)
+                    If Not form.Modal Then Exit Sub
+                    Dim later As New System.Windows.Forms.Timer With {.Interval = 1}
+                    AddHandler later.Tick,
+                        Sub(s As Object, t As EventArgs)
+                            later.Dispose()
+                            Dim open As List(Of Form) = Application.OpenForms.Cast(Of Form).ToList()
+                            If open.Any(Function(f) f.Modal AndAlso f.Visible) Then Exit Sub
+                            For Each f As Form In open.Where(Function(o) o.Visible AndAlso Not o.Enabled)
+                                f.Enabled = True
+                            Next
+                        End Sub
+                    later.Start()
+                End Sub
+            'モーダルの画面から Application.Exit で終えると、全ての画面が閉じても呼び出し元のメッセージループが終わらず
+            '（閉じた画面に終了を知らせる）、プログラムが残る。.NET と同じく、画面が全て閉じたら終える
+            AddHandler form.FormClosing,
+                Sub(sender As Object, e As FormClosingEventArgs)
+                    If Not form.Modal OrElse e.CloseReason <> CloseReason.ApplicationExitCall Then Exit Sub
+                    Dim later As New System.Windows.Forms.Timer With {.Interval = 1}
+                    AddHandler later.Tick, Sub(s As Object, t As EventArgs) If Application.OpenForms.Count = 0 Then Environment.Exit(0)
+                    later.Start()
                 End Sub
         End If
         For Each c As Control In If(parent, form).Controls

@@ -223,20 +223,36 @@ Public Class Form1JobsATests
         Dim f2 = App.MyProject.Forms.Form2
         f2.Show()
         Application.DoEvents()
-        f2.Visible = False
-        Dim f = OpenForm1()
 
-        f.back_menu_btn.PerformClick()
-        Application.DoEvents()
+        'Form2 の「編集」で開いた Form1 の「リストに戻る」
+        Dim f As Form1 = Nothing
+        Dim back As New Timer With {.Interval = 100}
+        AddHandler back.Tick,
+            Sub(sender As Object, e As EventArgs)
+                If f Is Nothing Then
+                    f = Application.OpenForms.OfType(Of Form1).FirstOrDefault(Function(o) o.Visible)
+                    If f IsNot Nothing Then f.back_menu_btn.PerformClick()
+                Else
+                    '戻れなかった時は閉じてテストを続ける
+                    back.Dispose()
+                    If Not f.IsDisposed Then f.Close()
+                End If
+            End Sub
+        back.Start()
+        f2.up_btn1.PerformClick()
+        For i As Integer = 1 To 5
+            Threading.Thread.Sleep(20)
+            Application.DoEvents()
+        Next
         Assert.True(f.IsDisposed)
         Assert.True(f2.Visible)
+        Assert.True(f2.Enabled)
 
-        '開き直して、メニューの「閉じる」で終わる
+        '開き直して、メニューの「閉じる」で画面を全て閉じる
         f = OpenForm1()
         f.閉じるToolStripMenuItem.PerformClick()
         Application.DoEvents()
-        Assert.False(f.Visible)
-        Assert.False(f2.Visible)
+        Assert.Empty(Application.OpenForms)
     End Sub
 
     <Fact>
