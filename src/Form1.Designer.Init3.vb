@@ -26,6 +26,7 @@ Partial Class Form1
         Me.maineme_chi_edu_college_mno6.Name = "maineme_chi_edu_college_mno6"
         Me.maineme_chi_edu_college_mno6.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_college_mno6.TabIndex = 4
+        Me.maineme_chi_edu_college_mno6.ValueMember = "collenge_name"
         '
         'maineme_chi_edu_high_school_mno6
         '
@@ -37,6 +38,7 @@ Partial Class Form1
         Me.maineme_chi_edu_high_school_mno6.Name = "maineme_chi_edu_high_school_mno6"
         Me.maineme_chi_edu_high_school_mno6.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_high_school_mno6.TabIndex = 5
+        Me.maineme_chi_edu_high_school_mno6.ValueMember = "school_name"
         '
         'maineme_chi_edu_mid_school_mno6
         '
@@ -48,6 +50,7 @@ Partial Class Form1
         Me.maineme_chi_edu_mid_school_mno6.Name = "maineme_chi_edu_mid_school_mno6"
         Me.maineme_chi_edu_mid_school_mno6.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_mid_school_mno6.TabIndex = 6
+        Me.maineme_chi_edu_mid_school_mno6.ValueMember = "school_name"
         '
         'maineme_chi_edu_ele_school_mno6
         '
@@ -59,6 +62,7 @@ Partial Class Form1
         Me.maineme_chi_edu_ele_school_mno6.Name = "maineme_chi_edu_ele_school_mno6"
         Me.maineme_chi_edu_ele_school_mno6.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_ele_school_mno6.TabIndex = 7
+        Me.maineme_chi_edu_ele_school_mno6.ValueMember = "school_name"
         '
         'maineme_chi_edu_kind_school_mno6
         '
@@ -70,6 +74,7 @@ Partial Class Form1
         Me.maineme_chi_edu_kind_school_mno6.Name = "maineme_chi_edu_kind_school_mno6"
         Me.maineme_chi_edu_kind_school_mno6.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_kind_school_mno6.TabIndex = 8
+        Me.maineme_chi_edu_kind_school_mno6.ValueMember = "school_name"
         '
         'maineme_chi_edu_school_type_label6
         '
@@ -470,6 +475,7 @@ Partial Class Form1
         Me.maineme_chi_edu_area_mno5.Name = "maineme_chi_edu_area_mno5"
         Me.maineme_chi_edu_area_mno5.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_area_mno5.TabIndex = 0
+        Me.maineme_chi_edu_area_mno5.ValueMember = "area_name"
         '
         'maineme_chi_edu_area_label5
         '
@@ -490,6 +496,7 @@ Partial Class Form1
         Me.maineme_chi_edu_study_mno5.Name = "maineme_chi_edu_study_mno5"
         Me.maineme_chi_edu_study_mno5.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_study_mno5.TabIndex = 2
+        Me.maineme_chi_edu_study_mno5.ValueMember = "study_name"
         '
         'maineme_chi_edu_colleges_label5
         '
@@ -510,6 +517,7 @@ Partial Class Form1
         Me.maineme_chi_edu_college_mno5.Name = "maineme_chi_edu_college_mno5"
         Me.maineme_chi_edu_college_mno5.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_college_mno5.TabIndex = 4
+        Me.maineme_chi_edu_college_mno5.ValueMember = "collenge_name"
         '
         'maineme_chi_edu_high_school_mno5
         '
@@ -521,6 +529,7 @@ Partial Class Form1
         Me.maineme_chi_edu_high_school_mno5.Name = "maineme_chi_edu_high_school_mno5"
         Me.maineme_chi_edu_high_school_mno5.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_high_school_mno5.TabIndex = 5
+        Me.maineme_chi_edu_high_school_mno5.ValueMember = "school_name"
         '
         'maineme_chi_edu_mid_school_mno5
         '
@@ -532,6 +541,7 @@ Partial Class Form1
         Me.maineme_chi_edu_mid_school_mno5.Name = "maineme_chi_edu_mid_school_mno5"
         Me.maineme_chi_edu_mid_school_mno5.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_mid_school_mno5.TabIndex = 6
+        Me.maineme_chi_edu_mid_school_mno5.ValueMember = "school_name"
         '
         'maineme_chi_edu_ele_school_mno5
         '
@@ -543,6 +553,7 @@ Partial Class Form1
         Me.maineme_chi_edu_ele_school_mno5.Name = "maineme_chi_edu_ele_school_mno5"
         Me.maineme_chi_edu_ele_school_mno5.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_ele_school_mno5.TabIndex = 7
+        Me.maineme_chi_edu_ele_school_mno5.ValueMember = "school_name"
         '
         'maineme_chi_edu_kind_school_mno5
         '
@@ -554,6 +565,7 @@ Partial Class Form1
         Me.maineme_chi_edu_kind_school_mno5.Name = "maineme_chi_edu_kind_school_mno5"
         Me.maineme_chi_edu_kind_school_mno5.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_kind_school_mno5.TabIndex = 8
+        Me.maineme_chi_edu_kind_school_mno5.ValueMember = "school_name"
         '
         'maineme_chi_edu_school_type_label5
         '
@@ -954,6 +966,7 @@ Partial Class Form1
         Me.maineme_chi_edu_area_mno4.Name = "maineme_chi_edu_area_mno4"
         Me.maineme_chi_edu_area_mno4.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_area_mno4.TabIndex = 0
+        Me.maineme_chi_edu_area_mno4.ValueMember = "area_name"
         '
         'maineme_chi_edu_area_label4
         '
@@ -974,6 +987,7 @@ Partial Class Form1
         Me.maineme_chi_edu_study_mno4.Name = "maineme_chi_edu_study_mno4"
         Me.maineme_chi_edu_study_mno4.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_study_mno4.TabIndex = 2
+        Me.maineme_chi_edu_study_mno4.ValueMember = "study_name"
         '
         'maineme_chi_edu_colleges_label4
         '
@@ -994,6 +1008,7 @@ Partial Class Form1
         Me.maineme_chi_edu_college_mno4.Name = "maineme_chi_edu_college_mno4"
         Me.maineme_chi_edu_college_mno4.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_college_mno4.TabIndex = 4
+        Me.maineme_chi_edu_college_mno4.ValueMember = "collenge_name"
         '
         'maineme_chi_edu_high_school_mno4
         '
@@ -1005,6 +1020,7 @@ Partial Class Form1
         Me.maineme_chi_edu_high_school_mno4.Name = "maineme_chi_edu_high_school_mno4"
         Me.maineme_chi_edu_high_school_mno4.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_high_school_mno4.TabIndex = 5
+        Me.maineme_chi_edu_high_school_mno4.ValueMember = "school_name"
         '
         'maineme_chi_edu_mid_school_mno4
         '
@@ -1016,6 +1032,7 @@ Partial Class Form1
         Me.maineme_chi_edu_mid_school_mno4.Name = "maineme_chi_edu_mid_school_mno4"
         Me.maineme_chi_edu_mid_school_mno4.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_mid_school_mno4.TabIndex = 6
+        Me.maineme_chi_edu_mid_school_mno4.ValueMember = "school_name"
         '
         'maineme_chi_edu_ele_school_mno4
         '
@@ -1027,6 +1044,7 @@ Partial Class Form1
         Me.maineme_chi_edu_ele_school_mno4.Name = "maineme_chi_edu_ele_school_mno4"
         Me.maineme_chi_edu_ele_school_mno4.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_ele_school_mno4.TabIndex = 7
+        Me.maineme_chi_edu_ele_school_mno4.ValueMember = "school_name"
         '
         'maineme_chi_edu_kind_school_mno4
         '
@@ -1038,6 +1056,7 @@ Partial Class Form1
         Me.maineme_chi_edu_kind_school_mno4.Name = "maineme_chi_edu_kind_school_mno4"
         Me.maineme_chi_edu_kind_school_mno4.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_kind_school_mno4.TabIndex = 8
+        Me.maineme_chi_edu_kind_school_mno4.ValueMember = "school_name"
         '
         'maineme_chi_edu_school_type_label4
         '
@@ -1438,6 +1457,7 @@ Partial Class Form1
         Me.maineme_chi_edu_area_mno3.Name = "maineme_chi_edu_area_mno3"
         Me.maineme_chi_edu_area_mno3.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_area_mno3.TabIndex = 0
+        Me.maineme_chi_edu_area_mno3.ValueMember = "area_name"
         '
         'maineme_chi_edu_area_label3
         '
@@ -1458,6 +1478,7 @@ Partial Class Form1
         Me.maineme_chi_edu_study_mno3.Name = "maineme_chi_edu_study_mno3"
         Me.maineme_chi_edu_study_mno3.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_study_mno3.TabIndex = 2
+        Me.maineme_chi_edu_study_mno3.ValueMember = "study_name"
         '
         'maineme_chi_edu_colleges_label3
         '
@@ -1478,6 +1499,7 @@ Partial Class Form1
         Me.maineme_chi_edu_college_mno3.Name = "maineme_chi_edu_college_mno3"
         Me.maineme_chi_edu_college_mno3.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_college_mno3.TabIndex = 4
+        Me.maineme_chi_edu_college_mno3.ValueMember = "collenge_name"
         '
         'maineme_chi_edu_high_school_mno3
         '
@@ -1489,6 +1511,7 @@ Partial Class Form1
         Me.maineme_chi_edu_high_school_mno3.Name = "maineme_chi_edu_high_school_mno3"
         Me.maineme_chi_edu_high_school_mno3.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_high_school_mno3.TabIndex = 5
+        Me.maineme_chi_edu_high_school_mno3.ValueMember = "school_name"
         '
         'maineme_chi_edu_mid_school_mno3
         '
@@ -1500,6 +1523,7 @@ Partial Class Form1
         Me.maineme_chi_edu_mid_school_mno3.Name = "maineme_chi_edu_mid_school_mno3"
         Me.maineme_chi_edu_mid_school_mno3.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_mid_school_mno3.TabIndex = 6
+        Me.maineme_chi_edu_mid_school_mno3.ValueMember = "school_name"
         '
         'maineme_chi_edu_ele_school_mno3
         '
@@ -1511,6 +1535,7 @@ Partial Class Form1
         Me.maineme_chi_edu_ele_school_mno3.Name = "maineme_chi_edu_ele_school_mno3"
         Me.maineme_chi_edu_ele_school_mno3.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_ele_school_mno3.TabIndex = 7
+        Me.maineme_chi_edu_ele_school_mno3.ValueMember = "school_name"
         '
         'maineme_chi_edu_kind_school_mno3
         '
@@ -1522,6 +1547,7 @@ Partial Class Form1
         Me.maineme_chi_edu_kind_school_mno3.Name = "maineme_chi_edu_kind_school_mno3"
         Me.maineme_chi_edu_kind_school_mno3.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_kind_school_mno3.TabIndex = 8
+        Me.maineme_chi_edu_kind_school_mno3.ValueMember = "school_name"
         '
         'maineme_chi_edu_school_type_label3
         '
@@ -1922,6 +1948,7 @@ Partial Class Form1
         Me.maineme_chi_edu_area_mno2.Name = "maineme_chi_edu_area_mno2"
         Me.maineme_chi_edu_area_mno2.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_area_mno2.TabIndex = 0
+        Me.maineme_chi_edu_area_mno2.ValueMember = "area_name"
         '
         'maineme_chi_edu_area_label2
         '
@@ -1942,6 +1969,7 @@ Partial Class Form1
         Me.maineme_chi_edu_study_mno2.Name = "maineme_chi_edu_study_mno2"
         Me.maineme_chi_edu_study_mno2.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_study_mno2.TabIndex = 2
+        Me.maineme_chi_edu_study_mno2.ValueMember = "study_name"
         '
         'maineme_chi_edu_colleges_label2
         '
@@ -1962,6 +1990,7 @@ Partial Class Form1
         Me.maineme_chi_edu_college_mno2.Name = "maineme_chi_edu_college_mno2"
         Me.maineme_chi_edu_college_mno2.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_college_mno2.TabIndex = 4
+        Me.maineme_chi_edu_college_mno2.ValueMember = "collenge_name"
         '
         'maineme_chi_edu_high_school_mno2
         '
@@ -1973,6 +2002,7 @@ Partial Class Form1
         Me.maineme_chi_edu_high_school_mno2.Name = "maineme_chi_edu_high_school_mno2"
         Me.maineme_chi_edu_high_school_mno2.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_high_school_mno2.TabIndex = 5
+        Me.maineme_chi_edu_high_school_mno2.ValueMember = "school_name"
         '
         'maineme_chi_edu_mid_school_mno2
         '
@@ -1984,6 +2014,7 @@ Partial Class Form1
         Me.maineme_chi_edu_mid_school_mno2.Name = "maineme_chi_edu_mid_school_mno2"
         Me.maineme_chi_edu_mid_school_mno2.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_mid_school_mno2.TabIndex = 6
+        Me.maineme_chi_edu_mid_school_mno2.ValueMember = "school_name"
         '
         'maineme_chi_edu_ele_school_mno2
         '
@@ -1995,6 +2026,7 @@ Partial Class Form1
         Me.maineme_chi_edu_ele_school_mno2.Name = "maineme_chi_edu_ele_school_mno2"
         Me.maineme_chi_edu_ele_school_mno2.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_ele_school_mno2.TabIndex = 7
+        Me.maineme_chi_edu_ele_school_mno2.ValueMember = "school_name"
         '
         'maineme_chi_edu_kind_school_mno2
         '
@@ -2006,6 +2038,7 @@ Partial Class Form1
         Me.maineme_chi_edu_kind_school_mno2.Name = "maineme_chi_edu_kind_school_mno2"
         Me.maineme_chi_edu_kind_school_mno2.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_kind_school_mno2.TabIndex = 8
+        Me.maineme_chi_edu_kind_school_mno2.ValueMember = "school_name"
         '
         'maineme_chi_edu_school_type_label2
         '
@@ -2406,6 +2439,7 @@ Partial Class Form1
         Me.maineme_chi_edu_area_mno1.Name = "maineme_chi_edu_area_mno1"
         Me.maineme_chi_edu_area_mno1.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_area_mno1.TabIndex = 0
+        Me.maineme_chi_edu_area_mno1.ValueMember = "area_name"
         '
         'maineme_chi_edu_area_label1
         '
@@ -2426,6 +2460,7 @@ Partial Class Form1
         Me.maineme_chi_edu_study_mno1.Name = "maineme_chi_edu_study_mno1"
         Me.maineme_chi_edu_study_mno1.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_study_mno1.TabIndex = 2
+        Me.maineme_chi_edu_study_mno1.ValueMember = "study_name"
         '
         'maineme_chi_edu_colleges_label1
         '
@@ -2446,6 +2481,7 @@ Partial Class Form1
         Me.maineme_chi_edu_college_mno1.Name = "maineme_chi_edu_college_mno1"
         Me.maineme_chi_edu_college_mno1.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_college_mno1.TabIndex = 4
+        Me.maineme_chi_edu_college_mno1.ValueMember = "collenge_name"
         '
         'maineme_chi_edu_high_school_mno1
         '
@@ -2457,6 +2493,7 @@ Partial Class Form1
         Me.maineme_chi_edu_high_school_mno1.Name = "maineme_chi_edu_high_school_mno1"
         Me.maineme_chi_edu_high_school_mno1.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_high_school_mno1.TabIndex = 5
+        Me.maineme_chi_edu_high_school_mno1.ValueMember = "school_name"
         '
         'maineme_chi_edu_mid_school_mno1
         '
@@ -2468,6 +2505,7 @@ Partial Class Form1
         Me.maineme_chi_edu_mid_school_mno1.Name = "maineme_chi_edu_mid_school_mno1"
         Me.maineme_chi_edu_mid_school_mno1.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_mid_school_mno1.TabIndex = 6
+        Me.maineme_chi_edu_mid_school_mno1.ValueMember = "school_name"
         '
         'maineme_chi_edu_ele_school_mno1
         '
@@ -2479,6 +2517,7 @@ Partial Class Form1
         Me.maineme_chi_edu_ele_school_mno1.Name = "maineme_chi_edu_ele_school_mno1"
         Me.maineme_chi_edu_ele_school_mno1.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_ele_school_mno1.TabIndex = 7
+        Me.maineme_chi_edu_ele_school_mno1.ValueMember = "school_name"
         '
         'maineme_chi_edu_kind_school_mno1
         '
@@ -2490,6 +2529,7 @@ Partial Class Form1
         Me.maineme_chi_edu_kind_school_mno1.Name = "maineme_chi_edu_kind_school_mno1"
         Me.maineme_chi_edu_kind_school_mno1.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_kind_school_mno1.TabIndex = 8
+        Me.maineme_chi_edu_kind_school_mno1.ValueMember = "school_name"
         '
         'maineme_chi_edu_school_type_label1
         '
@@ -3124,6 +3164,7 @@ Partial Class Form1
         Me.subeme_durable_goods_chg_combo.Name = "subeme_durable_goods_chg_combo"
         Me.subeme_durable_goods_chg_combo.Size = New System.Drawing.Size(100, 20)
         Me.subeme_durable_goods_chg_combo.TabIndex = 2
+        Me.subeme_durable_goods_chg_combo.ValueMember = "change_name"
         '
         'subeme_durable_goods_datalist
         '
@@ -3299,6 +3340,7 @@ Partial Class Form1
         Me.subeme_leisure_chg_combo.Name = "subeme_leisure_chg_combo"
         Me.subeme_leisure_chg_combo.Size = New System.Drawing.Size(100, 20)
         Me.subeme_leisure_chg_combo.TabIndex = 2
+        Me.subeme_leisure_chg_combo.ValueMember = "change_name"
         '
         'subeme_leisure_datalist
         '
@@ -3474,6 +3516,7 @@ Partial Class Form1
         Me.subeme_second_life_chg_combo.Name = "subeme_second_life_chg_combo"
         Me.subeme_second_life_chg_combo.Size = New System.Drawing.Size(100, 20)
         Me.subeme_second_life_chg_combo.TabIndex = 2
+        Me.subeme_second_life_chg_combo.ValueMember = "change_name"
         '
         'subeme_second_life_datalist
         '
@@ -3610,6 +3653,7 @@ Partial Class Form1
         Me.subeme_arrd_found_combo.Name = "subeme_arrd_found_combo"
         Me.subeme_arrd_found_combo.Size = New System.Drawing.Size(100, 20)
         Me.subeme_arrd_found_combo.TabIndex = 1
+        Me.subeme_arrd_found_combo.ValueMember = "prepara_name"
         '
         'subeme_arrd_found
         '
@@ -4005,6 +4049,7 @@ Partial Class Form1
         Me.subeme_chi_edu_area_mno8.Name = "subeme_chi_edu_area_mno8"
         Me.subeme_chi_edu_area_mno8.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_area_mno8.TabIndex = 0
+        Me.subeme_chi_edu_area_mno8.ValueMember = "area_name"
         '
         'subeme_chi_edu_area_label8
         '
@@ -4025,6 +4070,7 @@ Partial Class Form1
         Me.subeme_chi_edu_study_mno8.Name = "subeme_chi_edu_study_mno8"
         Me.subeme_chi_edu_study_mno8.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_study_mno8.TabIndex = 2
+        Me.subeme_chi_edu_study_mno8.ValueMember = "study_name"
         '
         'subeme_chi_edu_colleges_label8
         '
@@ -4045,6 +4091,7 @@ Partial Class Form1
         Me.subeme_chi_edu_college_mno8.Name = "subeme_chi_edu_college_mno8"
         Me.subeme_chi_edu_college_mno8.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_college_mno8.TabIndex = 4
+        Me.subeme_chi_edu_college_mno8.ValueMember = "collenge_name"
         '
         'subeme_chi_edu_high_school_mno8
         '
@@ -4056,6 +4103,7 @@ Partial Class Form1
         Me.subeme_chi_edu_high_school_mno8.Name = "subeme_chi_edu_high_school_mno8"
         Me.subeme_chi_edu_high_school_mno8.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_high_school_mno8.TabIndex = 5
+        Me.subeme_chi_edu_high_school_mno8.ValueMember = "school_name"
         '
         'subeme_chi_edu_mid_school_mno8
         '
@@ -4067,6 +4115,7 @@ Partial Class Form1
         Me.subeme_chi_edu_mid_school_mno8.Name = "subeme_chi_edu_mid_school_mno8"
         Me.subeme_chi_edu_mid_school_mno8.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_mid_school_mno8.TabIndex = 6
+        Me.subeme_chi_edu_mid_school_mno8.ValueMember = "school_name"
         '
         'subeme_chi_edu_ele_school_mno8
         '
@@ -4078,6 +4127,7 @@ Partial Class Form1
         Me.subeme_chi_edu_ele_school_mno8.Name = "subeme_chi_edu_ele_school_mno8"
         Me.subeme_chi_edu_ele_school_mno8.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_ele_school_mno8.TabIndex = 7
+        Me.subeme_chi_edu_ele_school_mno8.ValueMember = "school_name"
         '
         'subeme_chi_edu_kind_school_mno8
         '
@@ -4089,6 +4139,7 @@ Partial Class Form1
         Me.subeme_chi_edu_kind_school_mno8.Name = "subeme_chi_edu_kind_school_mno8"
         Me.subeme_chi_edu_kind_school_mno8.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_kind_school_mno8.TabIndex = 8
+        Me.subeme_chi_edu_kind_school_mno8.ValueMember = "school_name"
         '
         'subeme_chi_edu_school_type_label8
         '
@@ -4489,6 +4540,7 @@ Partial Class Form1
         Me.subeme_chi_edu_area_mno7.Name = "subeme_chi_edu_area_mno7"
         Me.subeme_chi_edu_area_mno7.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_area_mno7.TabIndex = 0
+        Me.subeme_chi_edu_area_mno7.ValueMember = "area_name"
         '
         'subeme_chi_edu_area_label7
         '
@@ -4509,6 +4561,7 @@ Partial Class Form1
         Me.subeme_chi_edu_study_mno7.Name = "subeme_chi_edu_study_mno7"
         Me.subeme_chi_edu_study_mno7.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_study_mno7.TabIndex = 2
+        Me.subeme_chi_edu_study_mno7.ValueMember = "study_name"
         '
         'subeme_chi_edu_colleges_label7
         '
@@ -4529,6 +4582,7 @@ Partial Class Form1
         Me.subeme_chi_edu_college_mno7.Name = "subeme_chi_edu_college_mno7"
         Me.subeme_chi_edu_college_mno7.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_college_mno7.TabIndex = 4
+        Me.subeme_chi_edu_college_mno7.ValueMember = "collenge_name"
         '
         'subeme_chi_edu_high_school_mno7
         '
@@ -4540,6 +4594,7 @@ Partial Class Form1
         Me.subeme_chi_edu_high_school_mno7.Name = "subeme_chi_edu_high_school_mno7"
         Me.subeme_chi_edu_high_school_mno7.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_high_school_mno7.TabIndex = 5
+        Me.subeme_chi_edu_high_school_mno7.ValueMember = "school_name"
         '
         'subeme_chi_edu_mid_school_mno7
         '
@@ -4551,6 +4606,7 @@ Partial Class Form1
         Me.subeme_chi_edu_mid_school_mno7.Name = "subeme_chi_edu_mid_school_mno7"
         Me.subeme_chi_edu_mid_school_mno7.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_mid_school_mno7.TabIndex = 6
+        Me.subeme_chi_edu_mid_school_mno7.ValueMember = "school_name"
         '
         'subeme_chi_edu_ele_school_mno7
         '
@@ -4562,6 +4618,7 @@ Partial Class Form1
         Me.subeme_chi_edu_ele_school_mno7.Name = "subeme_chi_edu_ele_school_mno7"
         Me.subeme_chi_edu_ele_school_mno7.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_ele_school_mno7.TabIndex = 7
+        Me.subeme_chi_edu_ele_school_mno7.ValueMember = "school_name"
         '
         'subeme_chi_edu_kind_school_mno7
         '
@@ -4573,6 +4630,7 @@ Partial Class Form1
         Me.subeme_chi_edu_kind_school_mno7.Name = "subeme_chi_edu_kind_school_mno7"
         Me.subeme_chi_edu_kind_school_mno7.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_kind_school_mno7.TabIndex = 8
+        Me.subeme_chi_edu_kind_school_mno7.ValueMember = "school_name"
         '
         'subeme_chi_edu_school_type_label7
         '
@@ -4973,6 +5031,7 @@ Partial Class Form1
         Me.subeme_chi_edu_area_mno6.Name = "subeme_chi_edu_area_mno6"
         Me.subeme_chi_edu_area_mno6.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_area_mno6.TabIndex = 0
+        Me.subeme_chi_edu_area_mno6.ValueMember = "area_name"
         '
         'subeme_chi_edu_area_label6
         '
@@ -4993,6 +5052,7 @@ Partial Class Form1
         Me.subeme_chi_edu_study_mno6.Name = "subeme_chi_edu_study_mno6"
         Me.subeme_chi_edu_study_mno6.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_study_mno6.TabIndex = 2
+        Me.subeme_chi_edu_study_mno6.ValueMember = "study_name"
         '
         'subeme_chi_edu_colleges_label6
         '
@@ -5013,6 +5073,7 @@ Partial Class Form1
         Me.subeme_chi_edu_college_mno6.Name = "subeme_chi_edu_college_mno6"
         Me.subeme_chi_edu_college_mno6.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_college_mno6.TabIndex = 4
+        Me.subeme_chi_edu_college_mno6.ValueMember = "collenge_name"
         '
         'subeme_chi_edu_high_school_mno6
         '
@@ -5024,6 +5085,7 @@ Partial Class Form1
         Me.subeme_chi_edu_high_school_mno6.Name = "subeme_chi_edu_high_school_mno6"
         Me.subeme_chi_edu_high_school_mno6.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_high_school_mno6.TabIndex = 5
+        Me.subeme_chi_edu_high_school_mno6.ValueMember = "school_name"
         '
         'subeme_chi_edu_mid_school_mno6
         '
@@ -5035,6 +5097,7 @@ Partial Class Form1
         Me.subeme_chi_edu_mid_school_mno6.Name = "subeme_chi_edu_mid_school_mno6"
         Me.subeme_chi_edu_mid_school_mno6.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_mid_school_mno6.TabIndex = 6
+        Me.subeme_chi_edu_mid_school_mno6.ValueMember = "school_name"
         '
         'subeme_chi_edu_ele_school_mno6
         '
@@ -5046,6 +5109,7 @@ Partial Class Form1
         Me.subeme_chi_edu_ele_school_mno6.Name = "subeme_chi_edu_ele_school_mno6"
         Me.subeme_chi_edu_ele_school_mno6.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_ele_school_mno6.TabIndex = 7
+        Me.subeme_chi_edu_ele_school_mno6.ValueMember = "school_name"
         '
         'subeme_chi_edu_kind_school_mno6
         '
@@ -5057,6 +5121,7 @@ Partial Class Form1
         Me.subeme_chi_edu_kind_school_mno6.Name = "subeme_chi_edu_kind_school_mno6"
         Me.subeme_chi_edu_kind_school_mno6.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_kind_school_mno6.TabIndex = 8
+        Me.subeme_chi_edu_kind_school_mno6.ValueMember = "school_name"
         '
         'subeme_chi_edu_school_type_label6
         '
@@ -5457,6 +5522,7 @@ Partial Class Form1
         Me.subeme_chi_edu_area_mno5.Name = "subeme_chi_edu_area_mno5"
         Me.subeme_chi_edu_area_mno5.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_area_mno5.TabIndex = 0
+        Me.subeme_chi_edu_area_mno5.ValueMember = "area_name"
         '
         'subeme_chi_edu_area_label5
         '
@@ -5477,6 +5543,7 @@ Partial Class Form1
         Me.subeme_chi_edu_study_mno5.Name = "subeme_chi_edu_study_mno5"
         Me.subeme_chi_edu_study_mno5.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_study_mno5.TabIndex = 2
+        Me.subeme_chi_edu_study_mno5.ValueMember = "study_name"
         '
         'subeme_chi_edu_colleges_label5
         '
@@ -5497,6 +5564,7 @@ Partial Class Form1
         Me.subeme_chi_edu_college_mno5.Name = "subeme_chi_edu_college_mno5"
         Me.subeme_chi_edu_college_mno5.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_college_mno5.TabIndex = 4
+        Me.subeme_chi_edu_college_mno5.ValueMember = "collenge_name"
         '
         'subeme_chi_edu_high_school_mno5
         '
@@ -5508,6 +5576,7 @@ Partial Class Form1
         Me.subeme_chi_edu_high_school_mno5.Name = "subeme_chi_edu_high_school_mno5"
         Me.subeme_chi_edu_high_school_mno5.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_high_school_mno5.TabIndex = 5
+        Me.subeme_chi_edu_high_school_mno5.ValueMember = "school_name"
         '
         'subeme_chi_edu_mid_school_mno5
         '
@@ -5519,6 +5588,7 @@ Partial Class Form1
         Me.subeme_chi_edu_mid_school_mno5.Name = "subeme_chi_edu_mid_school_mno5"
         Me.subeme_chi_edu_mid_school_mno5.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_mid_school_mno5.TabIndex = 6
+        Me.subeme_chi_edu_mid_school_mno5.ValueMember = "school_name"
         '
         'subeme_chi_edu_ele_school_mno5
         '
@@ -5530,6 +5600,7 @@ Partial Class Form1
         Me.subeme_chi_edu_ele_school_mno5.Name = "subeme_chi_edu_ele_school_mno5"
         Me.subeme_chi_edu_ele_school_mno5.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_ele_school_mno5.TabIndex = 7
+        Me.subeme_chi_edu_ele_school_mno5.ValueMember = "school_name"
         '
         'subeme_chi_edu_kind_school_mno5
         '
@@ -5541,6 +5612,7 @@ Partial Class Form1
         Me.subeme_chi_edu_kind_school_mno5.Name = "subeme_chi_edu_kind_school_mno5"
         Me.subeme_chi_edu_kind_school_mno5.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_kind_school_mno5.TabIndex = 8
+        Me.subeme_chi_edu_kind_school_mno5.ValueMember = "school_name"
         '
         'subeme_chi_edu_school_type_label5
         '
@@ -5941,6 +6013,7 @@ Partial Class Form1
         Me.subeme_chi_edu_area_mno4.Name = "subeme_chi_edu_area_mno4"
         Me.subeme_chi_edu_area_mno4.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_area_mno4.TabIndex = 0
+        Me.subeme_chi_edu_area_mno4.ValueMember = "area_name"
         '
         'subeme_chi_edu_area_label4
         '
@@ -5961,6 +6034,7 @@ Partial Class Form1
         Me.subeme_chi_edu_study_mno4.Name = "subeme_chi_edu_study_mno4"
         Me.subeme_chi_edu_study_mno4.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_study_mno4.TabIndex = 2
+        Me.subeme_chi_edu_study_mno4.ValueMember = "study_name"
         '
         'subeme_chi_edu_colleges_label4
         '
@@ -5981,6 +6055,7 @@ Partial Class Form1
         Me.subeme_chi_edu_college_mno4.Name = "subeme_chi_edu_college_mno4"
         Me.subeme_chi_edu_college_mno4.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_college_mno4.TabIndex = 4
+        Me.subeme_chi_edu_college_mno4.ValueMember = "collenge_name"
         '
         'subeme_chi_edu_high_school_mno4
         '
@@ -5992,6 +6067,7 @@ Partial Class Form1
         Me.subeme_chi_edu_high_school_mno4.Name = "subeme_chi_edu_high_school_mno4"
         Me.subeme_chi_edu_high_school_mno4.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_high_school_mno4.TabIndex = 5
+        Me.subeme_chi_edu_high_school_mno4.ValueMember = "school_name"
         '
         'subeme_chi_edu_mid_school_mno4
         '
@@ -6003,6 +6079,7 @@ Partial Class Form1
         Me.subeme_chi_edu_mid_school_mno4.Name = "subeme_chi_edu_mid_school_mno4"
         Me.subeme_chi_edu_mid_school_mno4.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_mid_school_mno4.TabIndex = 6
+        Me.subeme_chi_edu_mid_school_mno4.ValueMember = "school_name"
         '
         'subeme_chi_edu_ele_school_mno4
         '
@@ -6014,6 +6091,7 @@ Partial Class Form1
         Me.subeme_chi_edu_ele_school_mno4.Name = "subeme_chi_edu_ele_school_mno4"
         Me.subeme_chi_edu_ele_school_mno4.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_ele_school_mno4.TabIndex = 7
+        Me.subeme_chi_edu_ele_school_mno4.ValueMember = "school_name"
         '
         'subeme_chi_edu_kind_school_mno4
         '
@@ -6025,6 +6103,7 @@ Partial Class Form1
         Me.subeme_chi_edu_kind_school_mno4.Name = "subeme_chi_edu_kind_school_mno4"
         Me.subeme_chi_edu_kind_school_mno4.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_kind_school_mno4.TabIndex = 8
+        Me.subeme_chi_edu_kind_school_mno4.ValueMember = "school_name"
         '
         'subeme_chi_edu_school_type_label4
         '
@@ -6425,6 +6504,7 @@ Partial Class Form1
         Me.subeme_chi_edu_area_mno3.Name = "subeme_chi_edu_area_mno3"
         Me.subeme_chi_edu_area_mno3.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_area_mno3.TabIndex = 0
+        Me.subeme_chi_edu_area_mno3.ValueMember = "area_name"
         '
         'subeme_chi_edu_area_label3
         '
@@ -6445,6 +6525,7 @@ Partial Class Form1
         Me.subeme_chi_edu_study_mno3.Name = "subeme_chi_edu_study_mno3"
         Me.subeme_chi_edu_study_mno3.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_study_mno3.TabIndex = 2
+        Me.subeme_chi_edu_study_mno3.ValueMember = "study_name"
         '
         'subeme_chi_edu_colleges_label3
         '
@@ -6465,6 +6546,7 @@ Partial Class Form1
         Me.subeme_chi_edu_college_mno3.Name = "subeme_chi_edu_college_mno3"
         Me.subeme_chi_edu_college_mno3.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_college_mno3.TabIndex = 4
+        Me.subeme_chi_edu_college_mno3.ValueMember = "collenge_name"
         '
         'subeme_chi_edu_high_school_mno3
         '
@@ -6476,6 +6558,7 @@ Partial Class Form1
         Me.subeme_chi_edu_high_school_mno3.Name = "subeme_chi_edu_high_school_mno3"
         Me.subeme_chi_edu_high_school_mno3.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_high_school_mno3.TabIndex = 5
+        Me.subeme_chi_edu_high_school_mno3.ValueMember = "school_name"
         '
         'subeme_chi_edu_mid_school_mno3
         '
@@ -6487,6 +6570,7 @@ Partial Class Form1
         Me.subeme_chi_edu_mid_school_mno3.Name = "subeme_chi_edu_mid_school_mno3"
         Me.subeme_chi_edu_mid_school_mno3.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_mid_school_mno3.TabIndex = 6
+        Me.subeme_chi_edu_mid_school_mno3.ValueMember = "school_name"
         '
         'subeme_chi_edu_ele_school_mno3
         '
@@ -6498,6 +6582,7 @@ Partial Class Form1
         Me.subeme_chi_edu_ele_school_mno3.Name = "subeme_chi_edu_ele_school_mno3"
         Me.subeme_chi_edu_ele_school_mno3.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_ele_school_mno3.TabIndex = 7
+        Me.subeme_chi_edu_ele_school_mno3.ValueMember = "school_name"
         '
         'subeme_chi_edu_kind_school_mno3
         '
@@ -6509,6 +6594,7 @@ Partial Class Form1
         Me.subeme_chi_edu_kind_school_mno3.Name = "subeme_chi_edu_kind_school_mno3"
         Me.subeme_chi_edu_kind_school_mno3.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_kind_school_mno3.TabIndex = 8
+        Me.subeme_chi_edu_kind_school_mno3.ValueMember = "school_name"
         '
         'subeme_chi_edu_school_type_label3
         '
@@ -6909,6 +6995,7 @@ Partial Class Form1
         Me.subeme_chi_edu_area_mno2.Name = "subeme_chi_edu_area_mno2"
         Me.subeme_chi_edu_area_mno2.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_area_mno2.TabIndex = 0
+        Me.subeme_chi_edu_area_mno2.ValueMember = "area_name"
         '
         'subeme_chi_edu_area_label2
         '
@@ -6929,6 +7016,7 @@ Partial Class Form1
         Me.subeme_chi_edu_study_mno2.Name = "subeme_chi_edu_study_mno2"
         Me.subeme_chi_edu_study_mno2.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_study_mno2.TabIndex = 2
+        Me.subeme_chi_edu_study_mno2.ValueMember = "study_name"
         '
         'subeme_chi_edu_colleges_label2
         '
@@ -6949,6 +7037,7 @@ Partial Class Form1
         Me.subeme_chi_edu_college_mno2.Name = "subeme_chi_edu_college_mno2"
         Me.subeme_chi_edu_college_mno2.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_college_mno2.TabIndex = 4
+        Me.subeme_chi_edu_college_mno2.ValueMember = "collenge_name"
         '
         'subeme_chi_edu_high_school_mno2
         '
@@ -6960,6 +7049,7 @@ Partial Class Form1
         Me.subeme_chi_edu_high_school_mno2.Name = "subeme_chi_edu_high_school_mno2"
         Me.subeme_chi_edu_high_school_mno2.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_high_school_mno2.TabIndex = 5
+        Me.subeme_chi_edu_high_school_mno2.ValueMember = "school_name"
         '
         'subeme_chi_edu_mid_school_mno2
         '
@@ -6971,6 +7061,7 @@ Partial Class Form1
         Me.subeme_chi_edu_mid_school_mno2.Name = "subeme_chi_edu_mid_school_mno2"
         Me.subeme_chi_edu_mid_school_mno2.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_mid_school_mno2.TabIndex = 6
+        Me.subeme_chi_edu_mid_school_mno2.ValueMember = "school_name"
         '
         'subeme_chi_edu_ele_school_mno2
         '
@@ -6982,6 +7073,7 @@ Partial Class Form1
         Me.subeme_chi_edu_ele_school_mno2.Name = "subeme_chi_edu_ele_school_mno2"
         Me.subeme_chi_edu_ele_school_mno2.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_ele_school_mno2.TabIndex = 7
+        Me.subeme_chi_edu_ele_school_mno2.ValueMember = "school_name"
         '
         'subeme_chi_edu_kind_school_mno2
         '
@@ -6993,6 +7085,7 @@ Partial Class Form1
         Me.subeme_chi_edu_kind_school_mno2.Name = "subeme_chi_edu_kind_school_mno2"
         Me.subeme_chi_edu_kind_school_mno2.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_kind_school_mno2.TabIndex = 8
+        Me.subeme_chi_edu_kind_school_mno2.ValueMember = "school_name"
         '
         'subeme_chi_edu_school_type_label2
         '
@@ -7383,6 +7476,7 @@ Partial Class Form1
         Me.subeme_chi_edu_area_mno1.Name = "subeme_chi_edu_area_mno1"
         Me.subeme_chi_edu_area_mno1.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_area_mno1.TabIndex = 0
+        Me.subeme_chi_edu_area_mno1.ValueMember = "area_name"
         '
         'subeme_chi_edu_area_label1
         '
@@ -7403,6 +7497,7 @@ Partial Class Form1
         Me.subeme_chi_edu_study_mno1.Name = "subeme_chi_edu_study_mno1"
         Me.subeme_chi_edu_study_mno1.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_study_mno1.TabIndex = 2
+        Me.subeme_chi_edu_study_mno1.ValueMember = "study_name"
         '
         'subeme_chi_edu_colleges_label1
         '
@@ -7423,6 +7518,7 @@ Partial Class Form1
         Me.subeme_chi_edu_college_mno1.Name = "subeme_chi_edu_college_mno1"
         Me.subeme_chi_edu_college_mno1.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_college_mno1.TabIndex = 4
+        Me.subeme_chi_edu_college_mno1.ValueMember = "collenge_name"
         '
         'subeme_chi_edu_high_school_mno1
         '
@@ -7434,6 +7530,7 @@ Partial Class Form1
         Me.subeme_chi_edu_high_school_mno1.Name = "subeme_chi_edu_high_school_mno1"
         Me.subeme_chi_edu_high_school_mno1.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_high_school_mno1.TabIndex = 5
+        Me.subeme_chi_edu_high_school_mno1.ValueMember = "school_name"
         '
         'subeme_chi_edu_mid_school_mno1
         '
@@ -7445,6 +7542,7 @@ Partial Class Form1
         Me.subeme_chi_edu_mid_school_mno1.Name = "subeme_chi_edu_mid_school_mno1"
         Me.subeme_chi_edu_mid_school_mno1.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_mid_school_mno1.TabIndex = 6
+        Me.subeme_chi_edu_mid_school_mno1.ValueMember = "school_name"
         '
         'subeme_chi_edu_ele_school_mno1
         '
@@ -7456,6 +7554,7 @@ Partial Class Form1
         Me.subeme_chi_edu_ele_school_mno1.Name = "subeme_chi_edu_ele_school_mno1"
         Me.subeme_chi_edu_ele_school_mno1.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_ele_school_mno1.TabIndex = 7
+        Me.subeme_chi_edu_ele_school_mno1.ValueMember = "school_name"
         '
         'subeme_chi_edu_kind_school_mno1
         '
@@ -7467,6 +7566,7 @@ Partial Class Form1
         Me.subeme_chi_edu_kind_school_mno1.Name = "subeme_chi_edu_kind_school_mno1"
         Me.subeme_chi_edu_kind_school_mno1.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_kind_school_mno1.TabIndex = 8
+        Me.subeme_chi_edu_kind_school_mno1.ValueMember = "school_name"
         '
         'subeme_chi_edu_school_type_label1
         '
@@ -8104,6 +8204,7 @@ Partial Class Form1
         Me.maininc_durable_goods_chg_combo.Name = "maininc_durable_goods_chg_combo"
         Me.maininc_durable_goods_chg_combo.Size = New System.Drawing.Size(100, 20)
         Me.maininc_durable_goods_chg_combo.TabIndex = 2
+        Me.maininc_durable_goods_chg_combo.ValueMember = "change_name"
         '
         'maininc_durable_goods_datalist
         '
@@ -8279,6 +8380,7 @@ Partial Class Form1
         Me.maininc_leisure_chg_combo.Name = "maininc_leisure_chg_combo"
         Me.maininc_leisure_chg_combo.Size = New System.Drawing.Size(100, 20)
         Me.maininc_leisure_chg_combo.TabIndex = 2
+        Me.maininc_leisure_chg_combo.ValueMember = "change_name"
         '
         'maininc_leisure_datalist
         '
@@ -8454,6 +8556,7 @@ Partial Class Form1
         Me.maininc_second_life_chg_combo.Name = "maininc_second_life_chg_combo"
         Me.maininc_second_life_chg_combo.Size = New System.Drawing.Size(100, 20)
         Me.maininc_second_life_chg_combo.TabIndex = 2
+        Me.maininc_second_life_chg_combo.ValueMember = "change_name"
         '
         'maininc_second_life_datalist
         '
@@ -8590,6 +8693,7 @@ Partial Class Form1
         Me.maininc_arrd_found_combo.Name = "maininc_arrd_found_combo"
         Me.maininc_arrd_found_combo.Size = New System.Drawing.Size(100, 20)
         Me.maininc_arrd_found_combo.TabIndex = 1
+        Me.maininc_arrd_found_combo.ValueMember = "prepara_name"
         '
         'maininc_arrd_found
         '
@@ -8651,6 +8755,7 @@ Partial Class Form1
         Me.maininc_arrd_found_c1_combo.Name = "maininc_arrd_found_c1_combo"
         Me.maininc_arrd_found_c1_combo.Size = New System.Drawing.Size(100, 20)
         Me.maininc_arrd_found_c1_combo.TabIndex = 1
+        Me.maininc_arrd_found_c1_combo.ValueMember = "prepara_name"
         '
         'maininc_arrd_found_c1_bef_label
         '
@@ -8754,6 +8859,7 @@ Partial Class Form1
         Me.maininc_arrd_found_c2_combo.Name = "maininc_arrd_found_c2_combo"
         Me.maininc_arrd_found_c2_combo.Size = New System.Drawing.Size(100, 20)
         Me.maininc_arrd_found_c2_combo.TabIndex = 1
+        Me.maininc_arrd_found_c2_combo.ValueMember = "prepara_name"
         '
         'maininc_arrd_found_c2
         '
@@ -9149,6 +9255,7 @@ Partial Class Form1
         Me.maininc_chi_edu_area_mno7.Name = "maininc_chi_edu_area_mno7"
         Me.maininc_chi_edu_area_mno7.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_area_mno7.TabIndex = 0
+        Me.maininc_chi_edu_area_mno7.ValueMember = "area_name"
         '
         'maininc_chi_edu_area_label7
         '
@@ -9169,6 +9276,7 @@ Partial Class Form1
         Me.maininc_chi_edu_study_mno7.Name = "maininc_chi_edu_study_mno7"
         Me.maininc_chi_edu_study_mno7.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_study_mno7.TabIndex = 2
+        Me.maininc_chi_edu_study_mno7.ValueMember = "study_name"
         '
         'maininc_chi_edu_colleges_label7
         '
@@ -9189,6 +9297,7 @@ Partial Class Form1
         Me.maininc_chi_edu_college_mno7.Name = "maininc_chi_edu_college_mno7"
         Me.maininc_chi_edu_college_mno7.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_college_mno7.TabIndex = 4
+        Me.maininc_chi_edu_college_mno7.ValueMember = "collenge_name"
         '
         'maininc_chi_edu_high_school_mno7
         '
@@ -9200,6 +9309,7 @@ Partial Class Form1
         Me.maininc_chi_edu_high_school_mno7.Name = "maininc_chi_edu_high_school_mno7"
         Me.maininc_chi_edu_high_school_mno7.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_high_school_mno7.TabIndex = 5
+        Me.maininc_chi_edu_high_school_mno7.ValueMember = "school_name"
         '
         'maininc_chi_edu_mid_school_mno7
         '
@@ -9211,6 +9321,7 @@ Partial Class Form1
         Me.maininc_chi_edu_mid_school_mno7.Name = "maininc_chi_edu_mid_school_mno7"
         Me.maininc_chi_edu_mid_school_mno7.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_mid_school_mno7.TabIndex = 6
+        Me.maininc_chi_edu_mid_school_mno7.ValueMember = "school_name"
         '
         'maininc_chi_edu_ele_school_mno7
         '
@@ -9222,6 +9333,7 @@ Partial Class Form1
         Me.maininc_chi_edu_ele_school_mno7.Name = "maininc_chi_edu_ele_school_mno7"
         Me.maininc_chi_edu_ele_school_mno7.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_ele_school_mno7.TabIndex = 7
+        Me.maininc_chi_edu_ele_school_mno7.ValueMember = "school_name"
         '
         'maininc_chi_edu_kind_school_mno7
         '
@@ -9233,6 +9345,7 @@ Partial Class Form1
         Me.maininc_chi_edu_kind_school_mno7.Name = "maininc_chi_edu_kind_school_mno7"
         Me.maininc_chi_edu_kind_school_mno7.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_kind_school_mno7.TabIndex = 8
+        Me.maininc_chi_edu_kind_school_mno7.ValueMember = "school_name"
         '
         'maininc_chi_edu_school_type_label7
         '

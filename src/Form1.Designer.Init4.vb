@@ -143,6 +143,7 @@ Partial Class Form1
         Me.maininc_chi_edu_area_mno8.Name = "maininc_chi_edu_area_mno8"
         Me.maininc_chi_edu_area_mno8.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_area_mno8.TabIndex = 0
+        Me.maininc_chi_edu_area_mno8.ValueMember = "area_name"
         '
         'maininc_chi_edu_area_label8
         '
@@ -163,6 +164,7 @@ Partial Class Form1
         Me.maininc_chi_edu_study_mno8.Name = "maininc_chi_edu_study_mno8"
         Me.maininc_chi_edu_study_mno8.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_study_mno8.TabIndex = 2
+        Me.maininc_chi_edu_study_mno8.ValueMember = "study_name"
         '
         'maininc_chi_edu_colleges_label8
         '
@@ -183,6 +185,7 @@ Partial Class Form1
         Me.maininc_chi_edu_college_mno8.Name = "maininc_chi_edu_college_mno8"
         Me.maininc_chi_edu_college_mno8.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_college_mno8.TabIndex = 4
+        Me.maininc_chi_edu_college_mno8.ValueMember = "collenge_name"
         '
         'maininc_chi_edu_high_school_mno8
         '
@@ -194,6 +197,7 @@ Partial Class Form1
         Me.maininc_chi_edu_high_school_mno8.Name = "maininc_chi_edu_high_school_mno8"
         Me.maininc_chi_edu_high_school_mno8.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_high_school_mno8.TabIndex = 5
+        Me.maininc_chi_edu_high_school_mno8.ValueMember = "school_name"
         '
         'maininc_chi_edu_mid_school_mno8
         '
@@ -205,6 +209,7 @@ Partial Class Form1
         Me.maininc_chi_edu_mid_school_mno8.Name = "maininc_chi_edu_mid_school_mno8"
         Me.maininc_chi_edu_mid_school_mno8.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_mid_school_mno8.TabIndex = 6
+        Me.maininc_chi_edu_mid_school_mno8.ValueMember = "school_name"
         '
         'maininc_chi_edu_ele_school_mno8
         '
@@ -216,6 +221,7 @@ Partial Class Form1
         Me.maininc_chi_edu_ele_school_mno8.Name = "maininc_chi_edu_ele_school_mno8"
         Me.maininc_chi_edu_ele_school_mno8.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_ele_school_mno8.TabIndex = 7
+        Me.maininc_chi_edu_ele_school_mno8.ValueMember = "school_name"
         '
         'maininc_chi_edu_kind_school_mno8
         '
@@ -227,6 +233,7 @@ Partial Class Form1
         Me.maininc_chi_edu_kind_school_mno8.Name = "maininc_chi_edu_kind_school_mno8"
         Me.maininc_chi_edu_kind_school_mno8.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_kind_school_mno8.TabIndex = 8
+        Me.maininc_chi_edu_kind_school_mno8.ValueMember = "school_name"
         '
         'maininc_chi_edu_school_type_label8
         '
@@ -818,6 +825,7 @@ Partial Class Form1
         Me.maininc_chi_edu_area_mno6.Name = "maininc_chi_edu_area_mno6"
         Me.maininc_chi_edu_area_mno6.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_area_mno6.TabIndex = 0
+        Me.maininc_chi_edu_area_mno6.ValueMember = "area_name"
         '
         'maininc_chi_edu_area_label6
         '
@@ -838,6 +846,7 @@ Partial Class Form1
         Me.maininc_chi_edu_study_mno6.Name = "maininc_chi_edu_study_mno6"
         Me.maininc_chi_edu_study_mno6.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_study_mno6.TabIndex = 2
+        Me.maininc_chi_edu_study_mno6.ValueMember = "study_name"
         '
         'maininc_chi_edu_colleges_label6
         '
@@ -858,6 +867,7 @@ Partial Class Form1
         Me.maininc_chi_edu_college_mno6.Name = "maininc_chi_edu_college_mno6"
         Me.maininc_chi_edu_college_mno6.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_college_mno6.TabIndex = 4
+        Me.maininc_chi_edu_college_mno6.ValueMember = "collenge_name"
         '
         'maininc_chi_edu_high_school_mno6
         '
@@ -869,6 +879,7 @@ Partial Class Form1
         Me.maininc_chi_edu_high_school_mno6.Name = "maininc_chi_edu_high_school_mno6"
         Me.maininc_chi_edu_high_school_mno6.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_high_school_mno6.TabIndex = 5
+        Me.maininc_chi_edu_high_school_mno6.ValueMember = "school_name"
         '
         'maininc_chi_edu_mid_school_mno6
         '
@@ -880,6 +891,7 @@ Partial Class Form1
         Me.maininc_chi_edu_mid_school_mno6.Name = "maininc_chi_edu_mid_school_mno6"
         Me.maininc_chi_edu_mid_school_mno6.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_mid_school_mno6.TabIndex = 6
+        Me.maininc_chi_edu_mid_school_mno6.ValueMember = "school_name"
         '
         'maininc_chi_edu_ele_school_mno6
         '
@@ -891,6 +903,7 @@ Partial Class Form1
         Me.maininc_chi_edu_ele_school_mno6.Name = "maininc_chi_edu_ele_school_mno6"
         Me.maininc_chi_edu_ele_school_mno6.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_ele_school_mno6.TabIndex = 7
+        Me.maininc_chi_edu_ele_school_mno6.ValueMember = "school_name"
         '
         'maininc_chi_edu_kind_school_mno6
         '
@@ -902,6 +915,7 @@ Partial Class Form1
         Me.maininc_chi_edu_kind_school_mno6.Name = "maininc_chi_edu_kind_school_mno6"
         Me.maininc_chi_edu_kind_school_mno6.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_kind_school_mno6.TabIndex = 8
+        Me.maininc_chi_edu_kind_school_mno6.ValueMember = "school_name"
         '
         'maininc_chi_edu_school_type_label6
         '
@@ -1302,6 +1316,7 @@ Partial Class Form1
         Me.maininc_chi_edu_area_mno5.Name = "maininc_chi_edu_area_mno5"
         Me.maininc_chi_edu_area_mno5.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_area_mno5.TabIndex = 0
+        Me.maininc_chi_edu_area_mno5.ValueMember = "area_name"
         '
         'maininc_chi_edu_area_label5
         '
@@ -1322,6 +1337,7 @@ Partial Class Form1
         Me.maininc_chi_edu_study_mno5.Name = "maininc_chi_edu_study_mno5"
         Me.maininc_chi_edu_study_mno5.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_study_mno5.TabIndex = 2
+        Me.maininc_chi_edu_study_mno5.ValueMember = "study_name"
         '
         'maininc_chi_edu_colleges_label5
         '
@@ -1342,6 +1358,7 @@ Partial Class Form1
         Me.maininc_chi_edu_college_mno5.Name = "maininc_chi_edu_college_mno5"
         Me.maininc_chi_edu_college_mno5.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_college_mno5.TabIndex = 4
+        Me.maininc_chi_edu_college_mno5.ValueMember = "collenge_name"
         '
         'maininc_chi_edu_high_school_mno5
         '
@@ -1353,6 +1370,7 @@ Partial Class Form1
         Me.maininc_chi_edu_high_school_mno5.Name = "maininc_chi_edu_high_school_mno5"
         Me.maininc_chi_edu_high_school_mno5.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_high_school_mno5.TabIndex = 5
+        Me.maininc_chi_edu_high_school_mno5.ValueMember = "school_name"
         '
         'maininc_chi_edu_mid_school_mno5
         '
@@ -1364,6 +1382,7 @@ Partial Class Form1
         Me.maininc_chi_edu_mid_school_mno5.Name = "maininc_chi_edu_mid_school_mno5"
         Me.maininc_chi_edu_mid_school_mno5.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_mid_school_mno5.TabIndex = 6
+        Me.maininc_chi_edu_mid_school_mno5.ValueMember = "school_name"
         '
         'maininc_chi_edu_ele_school_mno5
         '
@@ -1375,6 +1394,7 @@ Partial Class Form1
         Me.maininc_chi_edu_ele_school_mno5.Name = "maininc_chi_edu_ele_school_mno5"
         Me.maininc_chi_edu_ele_school_mno5.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_ele_school_mno5.TabIndex = 7
+        Me.maininc_chi_edu_ele_school_mno5.ValueMember = "school_name"
         '
         'maininc_chi_edu_kind_school_mno5
         '
@@ -1386,6 +1406,7 @@ Partial Class Form1
         Me.maininc_chi_edu_kind_school_mno5.Name = "maininc_chi_edu_kind_school_mno5"
         Me.maininc_chi_edu_kind_school_mno5.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_kind_school_mno5.TabIndex = 8
+        Me.maininc_chi_edu_kind_school_mno5.ValueMember = "school_name"
         '
         'maininc_chi_edu_school_type_label5
         '
@@ -1786,6 +1807,7 @@ Partial Class Form1
         Me.maininc_chi_edu_area_mno4.Name = "maininc_chi_edu_area_mno4"
         Me.maininc_chi_edu_area_mno4.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_area_mno4.TabIndex = 0
+        Me.maininc_chi_edu_area_mno4.ValueMember = "area_name"
         '
         'maininc_chi_edu_area_label4
         '
@@ -1806,6 +1828,7 @@ Partial Class Form1
         Me.maininc_chi_edu_study_mno4.Name = "maininc_chi_edu_study_mno4"
         Me.maininc_chi_edu_study_mno4.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_study_mno4.TabIndex = 2
+        Me.maininc_chi_edu_study_mno4.ValueMember = "study_name"
         '
         'maininc_chi_edu_colleges_label4
         '
@@ -1826,6 +1849,7 @@ Partial Class Form1
         Me.maininc_chi_edu_college_mno4.Name = "maininc_chi_edu_college_mno4"
         Me.maininc_chi_edu_college_mno4.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_college_mno4.TabIndex = 4
+        Me.maininc_chi_edu_college_mno4.ValueMember = "collenge_name"
         '
         'maininc_chi_edu_high_school_mno4
         '
@@ -1837,6 +1861,7 @@ Partial Class Form1
         Me.maininc_chi_edu_high_school_mno4.Name = "maininc_chi_edu_high_school_mno4"
         Me.maininc_chi_edu_high_school_mno4.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_high_school_mno4.TabIndex = 5
+        Me.maininc_chi_edu_high_school_mno4.ValueMember = "school_name"
         '
         'maininc_chi_edu_mid_school_mno4
         '
@@ -1848,6 +1873,7 @@ Partial Class Form1
         Me.maininc_chi_edu_mid_school_mno4.Name = "maininc_chi_edu_mid_school_mno4"
         Me.maininc_chi_edu_mid_school_mno4.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_mid_school_mno4.TabIndex = 6
+        Me.maininc_chi_edu_mid_school_mno4.ValueMember = "school_name"
         '
         'maininc_chi_edu_ele_school_mno4
         '
@@ -1859,6 +1885,7 @@ Partial Class Form1
         Me.maininc_chi_edu_ele_school_mno4.Name = "maininc_chi_edu_ele_school_mno4"
         Me.maininc_chi_edu_ele_school_mno4.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_ele_school_mno4.TabIndex = 7
+        Me.maininc_chi_edu_ele_school_mno4.ValueMember = "school_name"
         '
         'maininc_chi_edu_kind_school_mno4
         '
@@ -1870,6 +1897,7 @@ Partial Class Form1
         Me.maininc_chi_edu_kind_school_mno4.Name = "maininc_chi_edu_kind_school_mno4"
         Me.maininc_chi_edu_kind_school_mno4.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_kind_school_mno4.TabIndex = 8
+        Me.maininc_chi_edu_kind_school_mno4.ValueMember = "school_name"
         '
         'maininc_chi_edu_school_type_label4
         '
@@ -2270,6 +2298,7 @@ Partial Class Form1
         Me.maininc_chi_edu_area_mno3.Name = "maininc_chi_edu_area_mno3"
         Me.maininc_chi_edu_area_mno3.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_area_mno3.TabIndex = 0
+        Me.maininc_chi_edu_area_mno3.ValueMember = "area_name"
         '
         'maininc_chi_edu_area_label3
         '
@@ -2290,6 +2319,7 @@ Partial Class Form1
         Me.maininc_chi_edu_study_mno3.Name = "maininc_chi_edu_study_mno3"
         Me.maininc_chi_edu_study_mno3.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_study_mno3.TabIndex = 2
+        Me.maininc_chi_edu_study_mno3.ValueMember = "study_name"
         '
         'maininc_chi_edu_colleges_label3
         '
@@ -2310,6 +2340,7 @@ Partial Class Form1
         Me.maininc_chi_edu_college_mno3.Name = "maininc_chi_edu_college_mno3"
         Me.maininc_chi_edu_college_mno3.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_college_mno3.TabIndex = 4
+        Me.maininc_chi_edu_college_mno3.ValueMember = "collenge_name"
         '
         'maininc_chi_edu_high_school_mno3
         '
@@ -2321,6 +2352,7 @@ Partial Class Form1
         Me.maininc_chi_edu_high_school_mno3.Name = "maininc_chi_edu_high_school_mno3"
         Me.maininc_chi_edu_high_school_mno3.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_high_school_mno3.TabIndex = 5
+        Me.maininc_chi_edu_high_school_mno3.ValueMember = "school_name"
         '
         'maininc_chi_edu_mid_school_mno3
         '
@@ -2332,6 +2364,7 @@ Partial Class Form1
         Me.maininc_chi_edu_mid_school_mno3.Name = "maininc_chi_edu_mid_school_mno3"
         Me.maininc_chi_edu_mid_school_mno3.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_mid_school_mno3.TabIndex = 6
+        Me.maininc_chi_edu_mid_school_mno3.ValueMember = "school_name"
         '
         'maininc_chi_edu_ele_school_mno3
         '
@@ -2343,6 +2376,7 @@ Partial Class Form1
         Me.maininc_chi_edu_ele_school_mno3.Name = "maininc_chi_edu_ele_school_mno3"
         Me.maininc_chi_edu_ele_school_mno3.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_ele_school_mno3.TabIndex = 7
+        Me.maininc_chi_edu_ele_school_mno3.ValueMember = "school_name"
         '
         'maininc_chi_edu_kind_school_mno3
         '
@@ -2354,6 +2388,7 @@ Partial Class Form1
         Me.maininc_chi_edu_kind_school_mno3.Name = "maininc_chi_edu_kind_school_mno3"
         Me.maininc_chi_edu_kind_school_mno3.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_kind_school_mno3.TabIndex = 8
+        Me.maininc_chi_edu_kind_school_mno3.ValueMember = "school_name"
         '
         'maininc_chi_edu_school_type_label3
         '
@@ -2754,6 +2789,7 @@ Partial Class Form1
         Me.maininc_chi_edu_area_mno2.Name = "maininc_chi_edu_area_mno2"
         Me.maininc_chi_edu_area_mno2.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_area_mno2.TabIndex = 0
+        Me.maininc_chi_edu_area_mno2.ValueMember = "area_name"
         '
         'maininc_chi_edu_area_label2
         '
@@ -2774,6 +2810,7 @@ Partial Class Form1
         Me.maininc_chi_edu_study_mno2.Name = "maininc_chi_edu_study_mno2"
         Me.maininc_chi_edu_study_mno2.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_study_mno2.TabIndex = 2
+        Me.maininc_chi_edu_study_mno2.ValueMember = "study_name"
         '
         'maininc_chi_edu_colleges_label2
         '
@@ -2794,6 +2831,7 @@ Partial Class Form1
         Me.maininc_chi_edu_college_mno2.Name = "maininc_chi_edu_college_mno2"
         Me.maininc_chi_edu_college_mno2.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_college_mno2.TabIndex = 4
+        Me.maininc_chi_edu_college_mno2.ValueMember = "collenge_name"
         '
         'maininc_chi_edu_high_school_mno2
         '
@@ -2805,6 +2843,7 @@ Partial Class Form1
         Me.maininc_chi_edu_high_school_mno2.Name = "maininc_chi_edu_high_school_mno2"
         Me.maininc_chi_edu_high_school_mno2.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_high_school_mno2.TabIndex = 5
+        Me.maininc_chi_edu_high_school_mno2.ValueMember = "school_name"
         '
         'maininc_chi_edu_mid_school_mno2
         '
@@ -2816,6 +2855,7 @@ Partial Class Form1
         Me.maininc_chi_edu_mid_school_mno2.Name = "maininc_chi_edu_mid_school_mno2"
         Me.maininc_chi_edu_mid_school_mno2.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_mid_school_mno2.TabIndex = 6
+        Me.maininc_chi_edu_mid_school_mno2.ValueMember = "school_name"
         '
         'maininc_chi_edu_ele_school_mno2
         '
@@ -2827,6 +2867,7 @@ Partial Class Form1
         Me.maininc_chi_edu_ele_school_mno2.Name = "maininc_chi_edu_ele_school_mno2"
         Me.maininc_chi_edu_ele_school_mno2.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_ele_school_mno2.TabIndex = 7
+        Me.maininc_chi_edu_ele_school_mno2.ValueMember = "school_name"
         '
         'maininc_chi_edu_kind_school_mno2
         '
@@ -2838,6 +2879,7 @@ Partial Class Form1
         Me.maininc_chi_edu_kind_school_mno2.Name = "maininc_chi_edu_kind_school_mno2"
         Me.maininc_chi_edu_kind_school_mno2.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_kind_school_mno2.TabIndex = 8
+        Me.maininc_chi_edu_kind_school_mno2.ValueMember = "school_name"
         '
         'maininc_chi_edu_school_type_label2
         '
@@ -3047,6 +3089,7 @@ Partial Class Form1
         Me.maininc_chi_edu_area_mno1.Name = "maininc_chi_edu_area_mno1"
         Me.maininc_chi_edu_area_mno1.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_area_mno1.TabIndex = 0
+        Me.maininc_chi_edu_area_mno1.ValueMember = "area_name"
         '
         'maininc_chi_edu_area_label1
         '
@@ -3067,6 +3110,7 @@ Partial Class Form1
         Me.maininc_chi_edu_study_mno1.Name = "maininc_chi_edu_study_mno1"
         Me.maininc_chi_edu_study_mno1.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_study_mno1.TabIndex = 2
+        Me.maininc_chi_edu_study_mno1.ValueMember = "study_name"
         '
         'maininc_chi_edu_colleges_label1
         '
@@ -3087,6 +3131,7 @@ Partial Class Form1
         Me.maininc_chi_edu_college_mno1.Name = "maininc_chi_edu_college_mno1"
         Me.maininc_chi_edu_college_mno1.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_college_mno1.TabIndex = 4
+        Me.maininc_chi_edu_college_mno1.ValueMember = "collenge_name"
         '
         'maininc_chi_edu_high_school_mno1
         '
@@ -3098,6 +3143,7 @@ Partial Class Form1
         Me.maininc_chi_edu_high_school_mno1.Name = "maininc_chi_edu_high_school_mno1"
         Me.maininc_chi_edu_high_school_mno1.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_high_school_mno1.TabIndex = 5
+        Me.maininc_chi_edu_high_school_mno1.ValueMember = "school_name"
         '
         'maininc_chi_edu_mid_school_mno1
         '
@@ -3109,6 +3155,7 @@ Partial Class Form1
         Me.maininc_chi_edu_mid_school_mno1.Name = "maininc_chi_edu_mid_school_mno1"
         Me.maininc_chi_edu_mid_school_mno1.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_mid_school_mno1.TabIndex = 6
+        Me.maininc_chi_edu_mid_school_mno1.ValueMember = "school_name"
         '
         'maininc_chi_edu_ele_school_mno1
         '
@@ -3120,6 +3167,7 @@ Partial Class Form1
         Me.maininc_chi_edu_ele_school_mno1.Name = "maininc_chi_edu_ele_school_mno1"
         Me.maininc_chi_edu_ele_school_mno1.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_ele_school_mno1.TabIndex = 7
+        Me.maininc_chi_edu_ele_school_mno1.ValueMember = "school_name"
         '
         'maininc_chi_edu_kind_school_mno1
         '
@@ -3131,6 +3179,7 @@ Partial Class Form1
         Me.maininc_chi_edu_kind_school_mno1.Name = "maininc_chi_edu_kind_school_mno1"
         Me.maininc_chi_edu_kind_school_mno1.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_kind_school_mno1.TabIndex = 8
+        Me.maininc_chi_edu_kind_school_mno1.ValueMember = "school_name"
         '
         'maininc_chi_edu_school_type_label1
         '
@@ -4382,6 +4431,7 @@ Partial Class Form1
         Me.subinc_arrd_found_combo.Name = "subinc_arrd_found_combo"
         Me.subinc_arrd_found_combo.Size = New System.Drawing.Size(100, 20)
         Me.subinc_arrd_found_combo.TabIndex = 1
+        Me.subinc_arrd_found_combo.ValueMember = "prepara_name"
         '
         'subinc_arrd_found
         '
@@ -4453,6 +4503,7 @@ Partial Class Form1
         Me.subinc_arrd_found_c1_combo.Name = "subinc_arrd_found_c1_combo"
         Me.subinc_arrd_found_c1_combo.Size = New System.Drawing.Size(100, 20)
         Me.subinc_arrd_found_c1_combo.TabIndex = 2
+        Me.subinc_arrd_found_c1_combo.ValueMember = "prepara_name"
         '
         'subinc_arrd_found_c1_aft_label
         '
@@ -4546,6 +4597,7 @@ Partial Class Form1
         Me.subinc_arrd_found_c2_combo.Name = "subinc_arrd_found_c2_combo"
         Me.subinc_arrd_found_c2_combo.Size = New System.Drawing.Size(100, 20)
         Me.subinc_arrd_found_c2_combo.TabIndex = 1
+        Me.subinc_arrd_found_c2_combo.ValueMember = "prepara_name"
         '
         'subinc_arrd_found_c2
         '
@@ -4941,6 +4993,7 @@ Partial Class Form1
         Me.subinc_chi_edu_area_mno5.Name = "subinc_chi_edu_area_mno5"
         Me.subinc_chi_edu_area_mno5.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_area_mno5.TabIndex = 0
+        Me.subinc_chi_edu_area_mno5.ValueMember = "area_name"
         '
         'subinc_chi_edu_area_label5
         '
@@ -4961,6 +5014,7 @@ Partial Class Form1
         Me.subinc_chi_edu_study_mno5.Name = "subinc_chi_edu_study_mno5"
         Me.subinc_chi_edu_study_mno5.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_study_mno5.TabIndex = 2
+        Me.subinc_chi_edu_study_mno5.ValueMember = "study_name"
         '
         'subinc_chi_edu_colleges_label5
         '
@@ -4981,6 +5035,7 @@ Partial Class Form1
         Me.subinc_chi_edu_college_mno5.Name = "subinc_chi_edu_college_mno5"
         Me.subinc_chi_edu_college_mno5.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_college_mno5.TabIndex = 4
+        Me.subinc_chi_edu_college_mno5.ValueMember = "collenge_name"
         '
         'subinc_chi_edu_high_school_mno5
         '
@@ -4992,6 +5047,7 @@ Partial Class Form1
         Me.subinc_chi_edu_high_school_mno5.Name = "subinc_chi_edu_high_school_mno5"
         Me.subinc_chi_edu_high_school_mno5.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_high_school_mno5.TabIndex = 5
+        Me.subinc_chi_edu_high_school_mno5.ValueMember = "school_name"
         '
         'subinc_chi_edu_mid_school_mno5
         '
@@ -5003,6 +5059,7 @@ Partial Class Form1
         Me.subinc_chi_edu_mid_school_mno5.Name = "subinc_chi_edu_mid_school_mno5"
         Me.subinc_chi_edu_mid_school_mno5.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_mid_school_mno5.TabIndex = 6
+        Me.subinc_chi_edu_mid_school_mno5.ValueMember = "school_name"
         '
         'subinc_chi_edu_ele_school_mno5
         '
@@ -5014,6 +5071,7 @@ Partial Class Form1
         Me.subinc_chi_edu_ele_school_mno5.Name = "subinc_chi_edu_ele_school_mno5"
         Me.subinc_chi_edu_ele_school_mno5.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_ele_school_mno5.TabIndex = 7
+        Me.subinc_chi_edu_ele_school_mno5.ValueMember = "school_name"
         '
         'subinc_chi_edu_kind_school_mno5
         '
@@ -5025,6 +5083,7 @@ Partial Class Form1
         Me.subinc_chi_edu_kind_school_mno5.Name = "subinc_chi_edu_kind_school_mno5"
         Me.subinc_chi_edu_kind_school_mno5.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_kind_school_mno5.TabIndex = 8
+        Me.subinc_chi_edu_kind_school_mno5.ValueMember = "school_name"
         '
         'subinc_chi_edu_school_type_label5
         '
@@ -5425,6 +5484,7 @@ Partial Class Form1
         Me.subinc_chi_edu_area_mno8.Name = "subinc_chi_edu_area_mno8"
         Me.subinc_chi_edu_area_mno8.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_area_mno8.TabIndex = 0
+        Me.subinc_chi_edu_area_mno8.ValueMember = "area_name"
         '
         'subinc_chi_edu_area_label8
         '
@@ -5445,6 +5505,7 @@ Partial Class Form1
         Me.subinc_chi_edu_study_mno8.Name = "subinc_chi_edu_study_mno8"
         Me.subinc_chi_edu_study_mno8.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_study_mno8.TabIndex = 2
+        Me.subinc_chi_edu_study_mno8.ValueMember = "study_name"
         '
         'subinc_chi_edu_colleges_label8
         '
@@ -5465,6 +5526,7 @@ Partial Class Form1
         Me.subinc_chi_edu_college_mno8.Name = "subinc_chi_edu_college_mno8"
         Me.subinc_chi_edu_college_mno8.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_college_mno8.TabIndex = 4
+        Me.subinc_chi_edu_college_mno8.ValueMember = "collenge_name"
         '
         'subinc_chi_edu_high_school_mno8
         '
@@ -5476,6 +5538,7 @@ Partial Class Form1
         Me.subinc_chi_edu_high_school_mno8.Name = "subinc_chi_edu_high_school_mno8"
         Me.subinc_chi_edu_high_school_mno8.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_high_school_mno8.TabIndex = 5
+        Me.subinc_chi_edu_high_school_mno8.ValueMember = "school_name"
         '
         'subinc_chi_edu_mid_school_mno8
         '
@@ -5487,6 +5550,7 @@ Partial Class Form1
         Me.subinc_chi_edu_mid_school_mno8.Name = "subinc_chi_edu_mid_school_mno8"
         Me.subinc_chi_edu_mid_school_mno8.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_mid_school_mno8.TabIndex = 6
+        Me.subinc_chi_edu_mid_school_mno8.ValueMember = "school_name"
         '
         'subinc_chi_edu_ele_school_mno8
         '
@@ -5498,6 +5562,7 @@ Partial Class Form1
         Me.subinc_chi_edu_ele_school_mno8.Name = "subinc_chi_edu_ele_school_mno8"
         Me.subinc_chi_edu_ele_school_mno8.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_ele_school_mno8.TabIndex = 7
+        Me.subinc_chi_edu_ele_school_mno8.ValueMember = "school_name"
         '
         'subinc_chi_edu_kind_school_mno8
         '
@@ -5509,6 +5574,7 @@ Partial Class Form1
         Me.subinc_chi_edu_kind_school_mno8.Name = "subinc_chi_edu_kind_school_mno8"
         Me.subinc_chi_edu_kind_school_mno8.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_kind_school_mno8.TabIndex = 8
+        Me.subinc_chi_edu_kind_school_mno8.ValueMember = "school_name"
         '
         'subinc_chi_edu_school_type_label8
         '
@@ -5909,6 +5975,7 @@ Partial Class Form1
         Me.subinc_chi_edu_area_mno7.Name = "subinc_chi_edu_area_mno7"
         Me.subinc_chi_edu_area_mno7.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_area_mno7.TabIndex = 0
+        Me.subinc_chi_edu_area_mno7.ValueMember = "area_name"
         '
         'subinc_chi_edu_area_label7
         '
@@ -5929,6 +5996,7 @@ Partial Class Form1
         Me.subinc_chi_edu_study_mno7.Name = "subinc_chi_edu_study_mno7"
         Me.subinc_chi_edu_study_mno7.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_study_mno7.TabIndex = 2
+        Me.subinc_chi_edu_study_mno7.ValueMember = "study_name"
         '
         'subinc_chi_edu_colleges_label7
         '
@@ -5949,6 +6017,7 @@ Partial Class Form1
         Me.subinc_chi_edu_college_mno7.Name = "subinc_chi_edu_college_mno7"
         Me.subinc_chi_edu_college_mno7.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_college_mno7.TabIndex = 4
+        Me.subinc_chi_edu_college_mno7.ValueMember = "collenge_name"
         '
         'subinc_chi_edu_high_school_mno7
         '
@@ -5960,6 +6029,7 @@ Partial Class Form1
         Me.subinc_chi_edu_high_school_mno7.Name = "subinc_chi_edu_high_school_mno7"
         Me.subinc_chi_edu_high_school_mno7.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_high_school_mno7.TabIndex = 5
+        Me.subinc_chi_edu_high_school_mno7.ValueMember = "school_name"
         '
         'subinc_chi_edu_mid_school_mno7
         '
@@ -5971,6 +6041,7 @@ Partial Class Form1
         Me.subinc_chi_edu_mid_school_mno7.Name = "subinc_chi_edu_mid_school_mno7"
         Me.subinc_chi_edu_mid_school_mno7.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_mid_school_mno7.TabIndex = 6
+        Me.subinc_chi_edu_mid_school_mno7.ValueMember = "school_name"
         '
         'subinc_chi_edu_ele_school_mno7
         '
@@ -5982,6 +6053,7 @@ Partial Class Form1
         Me.subinc_chi_edu_ele_school_mno7.Name = "subinc_chi_edu_ele_school_mno7"
         Me.subinc_chi_edu_ele_school_mno7.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_ele_school_mno7.TabIndex = 7
+        Me.subinc_chi_edu_ele_school_mno7.ValueMember = "school_name"
         '
         'subinc_chi_edu_kind_school_mno7
         '
@@ -5993,6 +6065,7 @@ Partial Class Form1
         Me.subinc_chi_edu_kind_school_mno7.Name = "subinc_chi_edu_kind_school_mno7"
         Me.subinc_chi_edu_kind_school_mno7.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_kind_school_mno7.TabIndex = 8
+        Me.subinc_chi_edu_kind_school_mno7.ValueMember = "school_name"
         '
         'subinc_chi_edu_school_type_label7
         '
@@ -6393,6 +6466,7 @@ Partial Class Form1
         Me.subinc_chi_edu_ele_school_mno6.Name = "subinc_chi_edu_ele_school_mno6"
         Me.subinc_chi_edu_ele_school_mno6.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_ele_school_mno6.TabIndex = 0
+        Me.subinc_chi_edu_ele_school_mno6.ValueMember = "school_name"
         '
         'subinc_chi_edu_kind_school_mno6
         '
@@ -6404,6 +6478,7 @@ Partial Class Form1
         Me.subinc_chi_edu_kind_school_mno6.Name = "subinc_chi_edu_kind_school_mno6"
         Me.subinc_chi_edu_kind_school_mno6.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_kind_school_mno6.TabIndex = 1
+        Me.subinc_chi_edu_kind_school_mno6.ValueMember = "school_name"
         '
         'subinc_chi_edu_school_type_label6
         '
@@ -6469,6 +6544,7 @@ Partial Class Form1
         Me.subinc_chi_edu_area_mno6.Name = "subinc_chi_edu_area_mno6"
         Me.subinc_chi_edu_area_mno6.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_area_mno6.TabIndex = 8
+        Me.subinc_chi_edu_area_mno6.ValueMember = "area_name"
         '
         'subinc_chi_edu_area_label6
         '
@@ -6489,6 +6565,7 @@ Partial Class Form1
         Me.subinc_chi_edu_study_mno6.Name = "subinc_chi_edu_study_mno6"
         Me.subinc_chi_edu_study_mno6.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_study_mno6.TabIndex = 10
+        Me.subinc_chi_edu_study_mno6.ValueMember = "study_name"
         '
         'subinc_chi_edu_colleges_label6
         '
@@ -6509,6 +6586,7 @@ Partial Class Form1
         Me.subinc_chi_edu_college_mno6.Name = "subinc_chi_edu_college_mno6"
         Me.subinc_chi_edu_college_mno6.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_college_mno6.TabIndex = 12
+        Me.subinc_chi_edu_college_mno6.ValueMember = "collenge_name"
         '
         'subinc_chi_edu_high_school_mno6
         '
@@ -6520,6 +6598,7 @@ Partial Class Form1
         Me.subinc_chi_edu_high_school_mno6.Name = "subinc_chi_edu_high_school_mno6"
         Me.subinc_chi_edu_high_school_mno6.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_high_school_mno6.TabIndex = 13
+        Me.subinc_chi_edu_high_school_mno6.ValueMember = "school_name"
         '
         'subinc_chi_edu_mid_school_mno6
         '
@@ -6531,6 +6610,7 @@ Partial Class Form1
         Me.subinc_chi_edu_mid_school_mno6.Name = "subinc_chi_edu_mid_school_mno6"
         Me.subinc_chi_edu_mid_school_mno6.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_mid_school_mno6.TabIndex = 14
+        Me.subinc_chi_edu_mid_school_mno6.ValueMember = "school_name"
         '
         'subinc_chi_edu_all_val_panel6
         '
@@ -6877,6 +6957,7 @@ Partial Class Form1
         Me.subinc_chi_edu_area_mno4.Name = "subinc_chi_edu_area_mno4"
         Me.subinc_chi_edu_area_mno4.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_area_mno4.TabIndex = 0
+        Me.subinc_chi_edu_area_mno4.ValueMember = "area_name"
         '
         'subinc_chi_edu_area_label4
         '
@@ -6897,6 +6978,7 @@ Partial Class Form1
         Me.subinc_chi_edu_study_mno4.Name = "subinc_chi_edu_study_mno4"
         Me.subinc_chi_edu_study_mno4.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_study_mno4.TabIndex = 2
+        Me.subinc_chi_edu_study_mno4.ValueMember = "study_name"
         '
         'subinc_chi_edu_colleges_label4
         '
@@ -6917,6 +6999,7 @@ Partial Class Form1
         Me.subinc_chi_edu_college_mno4.Name = "subinc_chi_edu_college_mno4"
         Me.subinc_chi_edu_college_mno4.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_college_mno4.TabIndex = 4
+        Me.subinc_chi_edu_college_mno4.ValueMember = "collenge_name"
         '
         'subinc_chi_edu_high_school_mno4
         '
@@ -6928,6 +7011,7 @@ Partial Class Form1
         Me.subinc_chi_edu_high_school_mno4.Name = "subinc_chi_edu_high_school_mno4"
         Me.subinc_chi_edu_high_school_mno4.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_high_school_mno4.TabIndex = 5
+        Me.subinc_chi_edu_high_school_mno4.ValueMember = "school_name"
         '
         'subinc_chi_edu_mid_school_mno4
         '
@@ -6939,6 +7023,7 @@ Partial Class Form1
         Me.subinc_chi_edu_mid_school_mno4.Name = "subinc_chi_edu_mid_school_mno4"
         Me.subinc_chi_edu_mid_school_mno4.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_mid_school_mno4.TabIndex = 6
+        Me.subinc_chi_edu_mid_school_mno4.ValueMember = "school_name"
         '
         'subinc_chi_edu_ele_school_mno4
         '
@@ -6950,6 +7035,7 @@ Partial Class Form1
         Me.subinc_chi_edu_ele_school_mno4.Name = "subinc_chi_edu_ele_school_mno4"
         Me.subinc_chi_edu_ele_school_mno4.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_ele_school_mno4.TabIndex = 7
+        Me.subinc_chi_edu_ele_school_mno4.ValueMember = "school_name"
         '
         'subinc_chi_edu_kind_school_mno4
         '
@@ -6961,6 +7047,7 @@ Partial Class Form1
         Me.subinc_chi_edu_kind_school_mno4.Name = "subinc_chi_edu_kind_school_mno4"
         Me.subinc_chi_edu_kind_school_mno4.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_kind_school_mno4.TabIndex = 8
+        Me.subinc_chi_edu_kind_school_mno4.ValueMember = "school_name"
         '
         'subinc_chi_edu_school_type_label4
         '
@@ -7361,6 +7448,7 @@ Partial Class Form1
         Me.subinc_chi_edu_area_mno3.Name = "subinc_chi_edu_area_mno3"
         Me.subinc_chi_edu_area_mno3.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_area_mno3.TabIndex = 0
+        Me.subinc_chi_edu_area_mno3.ValueMember = "area_name"
         '
         'subinc_chi_edu_area_label3
         '
@@ -7381,6 +7469,7 @@ Partial Class Form1
         Me.subinc_chi_edu_study_mno3.Name = "subinc_chi_edu_study_mno3"
         Me.subinc_chi_edu_study_mno3.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_study_mno3.TabIndex = 2
+        Me.subinc_chi_edu_study_mno3.ValueMember = "study_name"
         '
         'subinc_chi_edu_colleges_label3
         '
@@ -7401,6 +7490,7 @@ Partial Class Form1
         Me.subinc_chi_edu_college_mno3.Name = "subinc_chi_edu_college_mno3"
         Me.subinc_chi_edu_college_mno3.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_college_mno3.TabIndex = 4
+        Me.subinc_chi_edu_college_mno3.ValueMember = "collenge_name"
         '
         'subinc_chi_edu_high_school_mno3
         '
@@ -7412,6 +7502,7 @@ Partial Class Form1
         Me.subinc_chi_edu_high_school_mno3.Name = "subinc_chi_edu_high_school_mno3"
         Me.subinc_chi_edu_high_school_mno3.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_high_school_mno3.TabIndex = 5
+        Me.subinc_chi_edu_high_school_mno3.ValueMember = "school_name"
         '
         'subinc_chi_edu_mid_school_mno3
         '
@@ -7423,6 +7514,7 @@ Partial Class Form1
         Me.subinc_chi_edu_mid_school_mno3.Name = "subinc_chi_edu_mid_school_mno3"
         Me.subinc_chi_edu_mid_school_mno3.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_mid_school_mno3.TabIndex = 6
+        Me.subinc_chi_edu_mid_school_mno3.ValueMember = "school_name"
         '
         'subinc_chi_edu_ele_school_mno3
         '
@@ -7434,6 +7526,7 @@ Partial Class Form1
         Me.subinc_chi_edu_ele_school_mno3.Name = "subinc_chi_edu_ele_school_mno3"
         Me.subinc_chi_edu_ele_school_mno3.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_ele_school_mno3.TabIndex = 7
+        Me.subinc_chi_edu_ele_school_mno3.ValueMember = "school_name"
         '
         'subinc_chi_edu_kind_school_mno3
         '
@@ -7445,6 +7538,7 @@ Partial Class Form1
         Me.subinc_chi_edu_kind_school_mno3.Name = "subinc_chi_edu_kind_school_mno3"
         Me.subinc_chi_edu_kind_school_mno3.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_kind_school_mno3.TabIndex = 8
+        Me.subinc_chi_edu_kind_school_mno3.ValueMember = "school_name"
         '
         'subinc_chi_edu_school_type_label3
         '
@@ -7845,6 +7939,7 @@ Partial Class Form1
         Me.subinc_chi_edu_area_mno2.Name = "subinc_chi_edu_area_mno2"
         Me.subinc_chi_edu_area_mno2.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_area_mno2.TabIndex = 0
+        Me.subinc_chi_edu_area_mno2.ValueMember = "area_name"
         '
         'subinc_chi_edu_area_label2
         '
@@ -7865,6 +7960,7 @@ Partial Class Form1
         Me.subinc_chi_edu_study_mno2.Name = "subinc_chi_edu_study_mno2"
         Me.subinc_chi_edu_study_mno2.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_study_mno2.TabIndex = 2
+        Me.subinc_chi_edu_study_mno2.ValueMember = "study_name"
         '
         'subinc_chi_edu_colleges_label2
         '
@@ -7885,6 +7981,7 @@ Partial Class Form1
         Me.subinc_chi_edu_college_mno2.Name = "subinc_chi_edu_college_mno2"
         Me.subinc_chi_edu_college_mno2.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_college_mno2.TabIndex = 4
+        Me.subinc_chi_edu_college_mno2.ValueMember = "collenge_name"
         '
         'subinc_chi_edu_high_school_mno2
         '
@@ -7896,6 +7993,7 @@ Partial Class Form1
         Me.subinc_chi_edu_high_school_mno2.Name = "subinc_chi_edu_high_school_mno2"
         Me.subinc_chi_edu_high_school_mno2.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_high_school_mno2.TabIndex = 5
+        Me.subinc_chi_edu_high_school_mno2.ValueMember = "school_name"
         '
         'subinc_chi_edu_mid_school_mno2
         '
@@ -7907,6 +8005,7 @@ Partial Class Form1
         Me.subinc_chi_edu_mid_school_mno2.Name = "subinc_chi_edu_mid_school_mno2"
         Me.subinc_chi_edu_mid_school_mno2.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_mid_school_mno2.TabIndex = 6
+        Me.subinc_chi_edu_mid_school_mno2.ValueMember = "school_name"
         '
         'subinc_chi_edu_ele_school_mno2
         '
@@ -7918,6 +8017,7 @@ Partial Class Form1
         Me.subinc_chi_edu_ele_school_mno2.Name = "subinc_chi_edu_ele_school_mno2"
         Me.subinc_chi_edu_ele_school_mno2.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_ele_school_mno2.TabIndex = 7
+        Me.subinc_chi_edu_ele_school_mno2.ValueMember = "school_name"
         '
         'subinc_chi_edu_kind_school_mno2
         '
@@ -7929,6 +8029,7 @@ Partial Class Form1
         Me.subinc_chi_edu_kind_school_mno2.Name = "subinc_chi_edu_kind_school_mno2"
         Me.subinc_chi_edu_kind_school_mno2.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_kind_school_mno2.TabIndex = 8
+        Me.subinc_chi_edu_kind_school_mno2.ValueMember = "school_name"
         '
         'subinc_chi_edu_school_type_label2
         '
@@ -8329,6 +8430,7 @@ Partial Class Form1
         Me.subinc_chi_edu_area_mno1.Name = "subinc_chi_edu_area_mno1"
         Me.subinc_chi_edu_area_mno1.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_area_mno1.TabIndex = 0
+        Me.subinc_chi_edu_area_mno1.ValueMember = "area_name"
         '
         'subinc_chi_edu_area_label1
         '
@@ -8349,6 +8451,7 @@ Partial Class Form1
         Me.subinc_chi_edu_study_mno1.Name = "subinc_chi_edu_study_mno1"
         Me.subinc_chi_edu_study_mno1.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_study_mno1.TabIndex = 2
+        Me.subinc_chi_edu_study_mno1.ValueMember = "study_name"
         '
         'subinc_chi_edu_colleges_label1
         '
@@ -8369,6 +8472,7 @@ Partial Class Form1
         Me.subinc_chi_edu_college_mno1.Name = "subinc_chi_edu_college_mno1"
         Me.subinc_chi_edu_college_mno1.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_college_mno1.TabIndex = 4
+        Me.subinc_chi_edu_college_mno1.ValueMember = "collenge_name"
         '
         'subinc_chi_edu_high_school_mno1
         '
@@ -8380,6 +8484,7 @@ Partial Class Form1
         Me.subinc_chi_edu_high_school_mno1.Name = "subinc_chi_edu_high_school_mno1"
         Me.subinc_chi_edu_high_school_mno1.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_high_school_mno1.TabIndex = 5
+        Me.subinc_chi_edu_high_school_mno1.ValueMember = "school_name"
         '
         'subinc_chi_edu_mid_school_mno1
         '
@@ -8391,6 +8496,7 @@ Partial Class Form1
         Me.subinc_chi_edu_mid_school_mno1.Name = "subinc_chi_edu_mid_school_mno1"
         Me.subinc_chi_edu_mid_school_mno1.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_mid_school_mno1.TabIndex = 6
+        Me.subinc_chi_edu_mid_school_mno1.ValueMember = "school_name"
         '
         'subinc_chi_edu_ele_school_mno1
         '
@@ -8402,6 +8508,7 @@ Partial Class Form1
         Me.subinc_chi_edu_ele_school_mno1.Name = "subinc_chi_edu_ele_school_mno1"
         Me.subinc_chi_edu_ele_school_mno1.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_ele_school_mno1.TabIndex = 7
+        Me.subinc_chi_edu_ele_school_mno1.ValueMember = "school_name"
         '
         'subinc_chi_edu_kind_school_mno1
         '
@@ -8413,6 +8520,7 @@ Partial Class Form1
         Me.subinc_chi_edu_kind_school_mno1.Name = "subinc_chi_edu_kind_school_mno1"
         Me.subinc_chi_edu_kind_school_mno1.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_kind_school_mno1.TabIndex = 8
+        Me.subinc_chi_edu_kind_school_mno1.ValueMember = "school_name"
         '
         'subinc_chi_edu_school_type_label1
         '
