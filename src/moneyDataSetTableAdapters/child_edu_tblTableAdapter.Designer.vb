@@ -2113,7 +2113,9 @@ Namespace moneyDataSetTableAdapters
             Me._commandCollection(0).Parameters.Add("@fami_pat_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(1) = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._commandCollection(1).Connection = Me.Connection
-            Me._commandCollection(1).CommandText = "UPDATE child_edu_tbl SET sch_status_mno = @sch_status_mno, sch_status_grade = @sch_status_grade, chi"& _ 
+            Me._commandCollection(1).CommandText = "INSERT INTO child_edu_tbl (family_no, fami_pat_no, child_edu_no) SELECT @Original_family_no, @Origin"& _ 
+                "al_fami_pat_no, 1 WHERE NOT EXISTS (SELECT id FROM child_edu_tbl WHERE (family_no = @Original_family"& _ 
+                "_no) AND (fami_pat_no = @Original_fami_pat_no) AND (child_edu_no = 1));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"UPDATE child_edu_tbl SET sch_status_mno = @sch_status_mno, sch_status_grade = @sch_status_grade, chi"& _ 
                 "ld_edu_fs_no = @child_edu_fs_no WHERE (family_no = @Original_family_no) AND (fami_pat_no = @Original"& _ 
                 "_fami_pat_no) AND (child_edu_no = 1)"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
@@ -2418,7 +2420,9 @@ Namespace moneyDataSetTableAdapters
             Me._commandCollection(0).Parameters.Add("@fami_pat_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(1) = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._commandCollection(1).Connection = Me.Connection
-            Me._commandCollection(1).CommandText = "UPDATE child_edu_tbl SET sch_status_mno = @sch_status_mno, sch_status_grade = @sch_status_grade, chi"& _ 
+            Me._commandCollection(1).CommandText = "INSERT INTO child_edu_tbl (family_no, fami_pat_no, child_edu_no) SELECT @Original_family_no, @Origin"& _ 
+                "al_fami_pat_no, 2 WHERE NOT EXISTS (SELECT id FROM child_edu_tbl WHERE (family_no = @Original_family"& _ 
+                "_no) AND (fami_pat_no = @Original_fami_pat_no) AND (child_edu_no = 2));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"UPDATE child_edu_tbl SET sch_status_mno = @sch_status_mno, sch_status_grade = @sch_status_grade, chi"& _ 
                 "ld_edu_fs_no = @child_edu_fs_no WHERE (family_no = @Original_family_no) AND (fami_pat_no = @Original"& _ 
                 "_fami_pat_no) AND (child_edu_no = 2)"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
@@ -2723,7 +2727,9 @@ Namespace moneyDataSetTableAdapters
             Me._commandCollection(0).Parameters.Add("@fami_pat_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(1) = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._commandCollection(1).Connection = Me.Connection
-            Me._commandCollection(1).CommandText = "UPDATE child_edu_tbl SET sch_status_mno = @sch_status_mno, sch_status_grade = @sch_status_grade, chi"& _ 
+            Me._commandCollection(1).CommandText = "INSERT INTO child_edu_tbl (family_no, fami_pat_no, child_edu_no) SELECT @Original_family_no, @Origin"& _ 
+                "al_fami_pat_no, 3 WHERE NOT EXISTS (SELECT id FROM child_edu_tbl WHERE (family_no = @Original_family"& _ 
+                "_no) AND (fami_pat_no = @Original_fami_pat_no) AND (child_edu_no = 3));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"UPDATE child_edu_tbl SET sch_status_mno = @sch_status_mno, sch_status_grade = @sch_status_grade, chi"& _ 
                 "ld_edu_fs_no = @child_edu_fs_no WHERE (family_no = @Original_family_no) AND (fami_pat_no = @Original"& _ 
                 "_fami_pat_no) AND (child_edu_no = 3)"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
@@ -3028,7 +3034,9 @@ Namespace moneyDataSetTableAdapters
             Me._commandCollection(0).Parameters.Add("@fami_pat_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(1) = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._commandCollection(1).Connection = Me.Connection
-            Me._commandCollection(1).CommandText = "UPDATE child_edu_tbl SET sch_status_mno = @sch_status_mno, sch_status_grade = @sch_status_grade, chi"& _ 
+            Me._commandCollection(1).CommandText = "INSERT INTO child_edu_tbl (family_no, fami_pat_no, child_edu_no) SELECT @Original_family_no, @Origin"& _ 
+                "al_fami_pat_no, 4 WHERE NOT EXISTS (SELECT id FROM child_edu_tbl WHERE (family_no = @Original_family"& _ 
+                "_no) AND (fami_pat_no = @Original_fami_pat_no) AND (child_edu_no = 4));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"UPDATE child_edu_tbl SET sch_status_mno = @sch_status_mno, sch_status_grade = @sch_status_grade, chi"& _ 
                 "ld_edu_fs_no = @child_edu_fs_no WHERE (family_no = @Original_family_no) AND (fami_pat_no = @Original"& _ 
                 "_fami_pat_no) AND (child_edu_no = 4)"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
@@ -3333,7 +3341,9 @@ Namespace moneyDataSetTableAdapters
             Me._commandCollection(0).Parameters.Add("@fami_pat_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(1) = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._commandCollection(1).Connection = Me.Connection
-            Me._commandCollection(1).CommandText = "UPDATE child_edu_tbl SET sch_status_mno = @sch_status_mno, sch_status_grade = @sch_status_grade, chi"& _ 
+            Me._commandCollection(1).CommandText = "INSERT INTO child_edu_tbl (family_no, fami_pat_no, child_edu_no) SELECT @Original_family_no, @Origin"& _ 
+                "al_fami_pat_no, 5 WHERE NOT EXISTS (SELECT id FROM child_edu_tbl WHERE (family_no = @Original_family"& _ 
+                "_no) AND (fami_pat_no = @Original_fami_pat_no) AND (child_edu_no = 5));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"UPDATE child_edu_tbl SET sch_status_mno = @sch_status_mno, sch_status_grade = @sch_status_grade, chi"& _ 
                 "ld_edu_fs_no = @child_edu_fs_no WHERE (family_no = @Original_family_no) AND (fami_pat_no = @Original"& _ 
                 "_fami_pat_no) AND (child_edu_no = 5)"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
@@ -3638,7 +3648,9 @@ Namespace moneyDataSetTableAdapters
             Me._commandCollection(0).Parameters.Add("@fami_pat_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(1) = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._commandCollection(1).Connection = Me.Connection
-            Me._commandCollection(1).CommandText = "UPDATE child_edu_tbl SET sch_status_mno = @sch_status_mno, sch_status_grade = @sch_status_grade, chi"& _ 
+            Me._commandCollection(1).CommandText = "INSERT INTO child_edu_tbl (family_no, fami_pat_no, child_edu_no) SELECT @Original_family_no, @Origin"& _ 
+                "al_fami_pat_no, 6 WHERE NOT EXISTS (SELECT id FROM child_edu_tbl WHERE (family_no = @Original_family"& _ 
+                "_no) AND (fami_pat_no = @Original_fami_pat_no) AND (child_edu_no = 6));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"UPDATE child_edu_tbl SET sch_status_mno = @sch_status_mno, sch_status_grade = @sch_status_grade, chi"& _ 
                 "ld_edu_fs_no = @child_edu_fs_no WHERE (family_no = @Original_family_no) AND (fami_pat_no = @Original"& _ 
                 "_fami_pat_no) AND (child_edu_no = 6)"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
@@ -3943,7 +3955,9 @@ Namespace moneyDataSetTableAdapters
             Me._commandCollection(0).Parameters.Add("@fami_pat_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(1) = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._commandCollection(1).Connection = Me.Connection
-            Me._commandCollection(1).CommandText = "UPDATE child_edu_tbl SET sch_status_mno = @sch_status_mno, sch_status_grade = @sch_status_grade, chi"& _ 
+            Me._commandCollection(1).CommandText = "INSERT INTO child_edu_tbl (family_no, fami_pat_no, child_edu_no) SELECT @Original_family_no, @Origin"& _ 
+                "al_fami_pat_no, 7 WHERE NOT EXISTS (SELECT id FROM child_edu_tbl WHERE (family_no = @Original_family"& _ 
+                "_no) AND (fami_pat_no = @Original_fami_pat_no) AND (child_edu_no = 7));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"UPDATE child_edu_tbl SET sch_status_mno = @sch_status_mno, sch_status_grade = @sch_status_grade, chi"& _ 
                 "ld_edu_fs_no = @child_edu_fs_no WHERE (family_no = @Original_family_no) AND (fami_pat_no = @Original"& _ 
                 "_fami_pat_no) AND (child_edu_no = 7)"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
@@ -4248,7 +4262,9 @@ Namespace moneyDataSetTableAdapters
             Me._commandCollection(0).Parameters.Add("@fami_pat_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(1) = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._commandCollection(1).Connection = Me.Connection
-            Me._commandCollection(1).CommandText = "UPDATE child_edu_tbl SET sch_status_mno = @sch_status_mno, sch_status_grade = @sch_status_grade, chi"& _ 
+            Me._commandCollection(1).CommandText = "INSERT INTO child_edu_tbl (family_no, fami_pat_no, child_edu_no) SELECT @Original_family_no, @Origin"& _ 
+                "al_fami_pat_no, 8 WHERE NOT EXISTS (SELECT id FROM child_edu_tbl WHERE (family_no = @Original_family"& _ 
+                "_no) AND (fami_pat_no = @Original_fami_pat_no) AND (child_edu_no = 8));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"UPDATE child_edu_tbl SET sch_status_mno = @sch_status_mno, sch_status_grade = @sch_status_grade, chi"& _ 
                 "ld_edu_fs_no = @child_edu_fs_no WHERE (family_no = @Original_family_no) AND (fami_pat_no = @Original"& _ 
                 "_fami_pat_no) AND (child_edu_no = 8)"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text

@@ -238,7 +238,10 @@ Namespace moneyDataSetTableAdapters
             Me._commandCollection(0).Parameters.Add("@fami_pat_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(1) = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._commandCollection(1).Connection = Me.Connection
-            Me._commandCollection(1).CommandText = "UPDATE eme_chi_edu_tbl SET sch_status_mno = @sch_status_mno, sch_status_grade = @sch_status_grade, c"& _ 
+            Me._commandCollection(1).CommandText = "INSERT INTO eme_chi_edu_tbl (family_no, fami_pat_no, emergency_pat_no, child_edu_no) SELECT @Origina"& _ 
+                "l_family_no, @Original_fami_pat_no, 4, 8 WHERE NOT EXISTS (SELECT id FROM eme_chi_edu_tbl WHERE (fam"& _ 
+                "ily_no = @Original_family_no) AND (fami_pat_no = @Original_fami_pat_no) AND (emergency_pat_no = 4) A"& _ 
+                "ND (child_edu_no = 8));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"UPDATE eme_chi_edu_tbl SET sch_status_mno = @sch_status_mno, sch_status_grade = @sch_status_grade, c"& _ 
                 "hild_edu_fs_no = @child_edu_fs_no WHERE (family_no = @Original_family_no) AND (fami_pat_no = @Origin"& _ 
                 "al_fami_pat_no) AND (emergency_pat_no = 4) AND (child_edu_no = 8)"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text

@@ -2248,7 +2248,10 @@ Namespace moneyDataSetTableAdapters
             Me._commandCollection(0).Parameters.Add("@fami_pat_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(1) = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._commandCollection(1).Connection = Me.Connection
-            Me._commandCollection(1).CommandText = "UPDATE eme_chi_edu_tbl SET sch_status_mno = @sch_status_mno, sch_status_grade = @sch_status_grade, c"& _ 
+            Me._commandCollection(1).CommandText = "INSERT INTO eme_chi_edu_tbl (family_no, fami_pat_no, emergency_pat_no, child_edu_no) SELECT @Origina"& _ 
+                "l_family_no, @Original_fami_pat_no, 1, 1 WHERE NOT EXISTS (SELECT id FROM eme_chi_edu_tbl WHERE (fam"& _ 
+                "ily_no = @Original_family_no) AND (fami_pat_no = @Original_fami_pat_no) AND (emergency_pat_no = 1) A"& _ 
+                "ND (child_edu_no = 1));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"UPDATE eme_chi_edu_tbl SET sch_status_mno = @sch_status_mno, sch_status_grade = @sch_status_grade, c"& _ 
                 "hild_edu_fs_no = @child_edu_fs_no WHERE (family_no = @Original_family_no) AND (fami_pat_no = @Origin"& _ 
                 "al_fami_pat_no) AND (emergency_pat_no = 1) AND (child_edu_no = 1)"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
@@ -2557,7 +2560,10 @@ Namespace moneyDataSetTableAdapters
             Me._commandCollection(0).Parameters.Add("@fami_pat_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(1) = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._commandCollection(1).Connection = Me.Connection
-            Me._commandCollection(1).CommandText = "UPDATE eme_chi_edu_tbl SET sch_status_mno = @sch_status_mno, sch_status_grade = @sch_status_grade, c"& _ 
+            Me._commandCollection(1).CommandText = "INSERT INTO eme_chi_edu_tbl (family_no, fami_pat_no, emergency_pat_no, child_edu_no) SELECT @Origina"& _ 
+                "l_family_no, @Original_fami_pat_no, 1, 2 WHERE NOT EXISTS (SELECT id FROM eme_chi_edu_tbl WHERE (fam"& _ 
+                "ily_no = @Original_family_no) AND (fami_pat_no = @Original_fami_pat_no) AND (emergency_pat_no = 1) A"& _ 
+                "ND (child_edu_no = 2));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"UPDATE eme_chi_edu_tbl SET sch_status_mno = @sch_status_mno, sch_status_grade = @sch_status_grade, c"& _ 
                 "hild_edu_fs_no = @child_edu_fs_no WHERE (family_no = @Original_family_no) AND (fami_pat_no = @Origin"& _ 
                 "al_fami_pat_no) AND (emergency_pat_no = 1) AND (child_edu_no = 2)"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
@@ -2866,7 +2872,10 @@ Namespace moneyDataSetTableAdapters
             Me._commandCollection(0).Parameters.Add("@fami_pat_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(1) = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._commandCollection(1).Connection = Me.Connection
-            Me._commandCollection(1).CommandText = "UPDATE eme_chi_edu_tbl SET sch_status_mno = @sch_status_mno, sch_status_grade = @sch_status_grade, c"& _ 
+            Me._commandCollection(1).CommandText = "INSERT INTO eme_chi_edu_tbl (family_no, fami_pat_no, emergency_pat_no, child_edu_no) SELECT @Origina"& _ 
+                "l_family_no, @Original_fami_pat_no, 1, 3 WHERE NOT EXISTS (SELECT id FROM eme_chi_edu_tbl WHERE (fam"& _ 
+                "ily_no = @Original_family_no) AND (fami_pat_no = @Original_fami_pat_no) AND (emergency_pat_no = 1) A"& _ 
+                "ND (child_edu_no = 3));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"UPDATE eme_chi_edu_tbl SET sch_status_mno = @sch_status_mno, sch_status_grade = @sch_status_grade, c"& _ 
                 "hild_edu_fs_no = @child_edu_fs_no WHERE (family_no = @Original_family_no) AND (fami_pat_no = @Origin"& _ 
                 "al_fami_pat_no) AND (emergency_pat_no = 1) AND (child_edu_no = 3)"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
@@ -3175,7 +3184,10 @@ Namespace moneyDataSetTableAdapters
             Me._commandCollection(0).Parameters.Add("@fami_pat_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(1) = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._commandCollection(1).Connection = Me.Connection
-            Me._commandCollection(1).CommandText = "UPDATE eme_chi_edu_tbl SET sch_status_mno = @sch_status_mno, sch_status_grade = @sch_status_grade, c"& _ 
+            Me._commandCollection(1).CommandText = "INSERT INTO eme_chi_edu_tbl (family_no, fami_pat_no, emergency_pat_no, child_edu_no) SELECT @Origina"& _ 
+                "l_family_no, @Original_fami_pat_no, 1, 4 WHERE NOT EXISTS (SELECT id FROM eme_chi_edu_tbl WHERE (fam"& _ 
+                "ily_no = @Original_family_no) AND (fami_pat_no = @Original_fami_pat_no) AND (emergency_pat_no = 1) A"& _ 
+                "ND (child_edu_no = 4));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"UPDATE eme_chi_edu_tbl SET sch_status_mno = @sch_status_mno, sch_status_grade = @sch_status_grade, c"& _ 
                 "hild_edu_fs_no = @child_edu_fs_no WHERE (family_no = @Original_family_no) AND (fami_pat_no = @Origin"& _ 
                 "al_fami_pat_no) AND (emergency_pat_no = 1) AND (child_edu_no = 4)"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
@@ -3484,7 +3496,10 @@ Namespace moneyDataSetTableAdapters
             Me._commandCollection(0).Parameters.Add("@fami_pat_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(1) = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._commandCollection(1).Connection = Me.Connection
-            Me._commandCollection(1).CommandText = "UPDATE eme_chi_edu_tbl SET sch_status_mno = @sch_status_mno, sch_status_grade = @sch_status_grade, c"& _ 
+            Me._commandCollection(1).CommandText = "INSERT INTO eme_chi_edu_tbl (family_no, fami_pat_no, emergency_pat_no, child_edu_no) SELECT @Origina"& _ 
+                "l_family_no, @Original_fami_pat_no, 1, 5 WHERE NOT EXISTS (SELECT id FROM eme_chi_edu_tbl WHERE (fam"& _ 
+                "ily_no = @Original_family_no) AND (fami_pat_no = @Original_fami_pat_no) AND (emergency_pat_no = 1) A"& _ 
+                "ND (child_edu_no = 5));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"UPDATE eme_chi_edu_tbl SET sch_status_mno = @sch_status_mno, sch_status_grade = @sch_status_grade, c"& _ 
                 "hild_edu_fs_no = @child_edu_fs_no WHERE (family_no = @Original_family_no) AND (fami_pat_no = @Origin"& _ 
                 "al_fami_pat_no) AND (emergency_pat_no = 1) AND (child_edu_no = 5)"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
@@ -3793,7 +3808,10 @@ Namespace moneyDataSetTableAdapters
             Me._commandCollection(0).Parameters.Add("@fami_pat_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(1) = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._commandCollection(1).Connection = Me.Connection
-            Me._commandCollection(1).CommandText = "UPDATE eme_chi_edu_tbl SET sch_status_mno = @sch_status_mno, sch_status_grade = @sch_status_grade, c"& _ 
+            Me._commandCollection(1).CommandText = "INSERT INTO eme_chi_edu_tbl (family_no, fami_pat_no, emergency_pat_no, child_edu_no) SELECT @Origina"& _ 
+                "l_family_no, @Original_fami_pat_no, 1, 6 WHERE NOT EXISTS (SELECT id FROM eme_chi_edu_tbl WHERE (fam"& _ 
+                "ily_no = @Original_family_no) AND (fami_pat_no = @Original_fami_pat_no) AND (emergency_pat_no = 1) A"& _ 
+                "ND (child_edu_no = 6));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"UPDATE eme_chi_edu_tbl SET sch_status_mno = @sch_status_mno, sch_status_grade = @sch_status_grade, c"& _ 
                 "hild_edu_fs_no = @child_edu_fs_no WHERE (family_no = @Original_family_no) AND (fami_pat_no = @Origin"& _ 
                 "al_fami_pat_no) AND (emergency_pat_no = 1) AND (child_edu_no = 6)"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
@@ -4102,7 +4120,10 @@ Namespace moneyDataSetTableAdapters
             Me._commandCollection(0).Parameters.Add("@fami_pat_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(1) = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._commandCollection(1).Connection = Me.Connection
-            Me._commandCollection(1).CommandText = "UPDATE eme_chi_edu_tbl SET sch_status_mno = @sch_status_mno, sch_status_grade = @sch_status_grade, c"& _ 
+            Me._commandCollection(1).CommandText = "INSERT INTO eme_chi_edu_tbl (family_no, fami_pat_no, emergency_pat_no, child_edu_no) SELECT @Origina"& _ 
+                "l_family_no, @Original_fami_pat_no, 1, 7 WHERE NOT EXISTS (SELECT id FROM eme_chi_edu_tbl WHERE (fam"& _ 
+                "ily_no = @Original_family_no) AND (fami_pat_no = @Original_fami_pat_no) AND (emergency_pat_no = 1) A"& _ 
+                "ND (child_edu_no = 7));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"UPDATE eme_chi_edu_tbl SET sch_status_mno = @sch_status_mno, sch_status_grade = @sch_status_grade, c"& _ 
                 "hild_edu_fs_no = @child_edu_fs_no WHERE (family_no = @Original_family_no) AND (fami_pat_no = @Origin"& _ 
                 "al_fami_pat_no) AND (emergency_pat_no = 1) AND (child_edu_no = 7)"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
@@ -4411,7 +4432,10 @@ Namespace moneyDataSetTableAdapters
             Me._commandCollection(0).Parameters.Add("@fami_pat_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(1) = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._commandCollection(1).Connection = Me.Connection
-            Me._commandCollection(1).CommandText = "UPDATE eme_chi_edu_tbl SET sch_status_mno = @sch_status_mno, sch_status_grade = @sch_status_grade, c"& _ 
+            Me._commandCollection(1).CommandText = "INSERT INTO eme_chi_edu_tbl (family_no, fami_pat_no, emergency_pat_no, child_edu_no) SELECT @Origina"& _ 
+                "l_family_no, @Original_fami_pat_no, 1, 8 WHERE NOT EXISTS (SELECT id FROM eme_chi_edu_tbl WHERE (fam"& _ 
+                "ily_no = @Original_family_no) AND (fami_pat_no = @Original_fami_pat_no) AND (emergency_pat_no = 1) A"& _ 
+                "ND (child_edu_no = 8));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"UPDATE eme_chi_edu_tbl SET sch_status_mno = @sch_status_mno, sch_status_grade = @sch_status_grade, c"& _ 
                 "hild_edu_fs_no = @child_edu_fs_no WHERE (family_no = @Original_family_no) AND (fami_pat_no = @Origin"& _ 
                 "al_fami_pat_no) AND (emergency_pat_no = 1) AND (child_edu_no = 8)"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
@@ -4720,7 +4744,10 @@ Namespace moneyDataSetTableAdapters
             Me._commandCollection(0).Parameters.Add("@fami_pat_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(1) = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._commandCollection(1).Connection = Me.Connection
-            Me._commandCollection(1).CommandText = "UPDATE eme_chi_edu_tbl SET sch_status_mno = @sch_status_mno, sch_status_grade = @sch_status_grade, c"& _ 
+            Me._commandCollection(1).CommandText = "INSERT INTO eme_chi_edu_tbl (family_no, fami_pat_no, emergency_pat_no, child_edu_no) SELECT @Origina"& _ 
+                "l_family_no, @Original_fami_pat_no, 2, 1 WHERE NOT EXISTS (SELECT id FROM eme_chi_edu_tbl WHERE (fam"& _ 
+                "ily_no = @Original_family_no) AND (fami_pat_no = @Original_fami_pat_no) AND (emergency_pat_no = 2) A"& _ 
+                "ND (child_edu_no = 1));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"UPDATE eme_chi_edu_tbl SET sch_status_mno = @sch_status_mno, sch_status_grade = @sch_status_grade, c"& _ 
                 "hild_edu_fs_no = @child_edu_fs_no WHERE (family_no = @Original_family_no) AND (fami_pat_no = @Origin"& _ 
                 "al_fami_pat_no) AND (emergency_pat_no = 2) AND (child_edu_no = 1)"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
@@ -5029,7 +5056,10 @@ Namespace moneyDataSetTableAdapters
             Me._commandCollection(0).Parameters.Add("@fami_pat_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(1) = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._commandCollection(1).Connection = Me.Connection
-            Me._commandCollection(1).CommandText = "UPDATE eme_chi_edu_tbl SET sch_status_mno = @sch_status_mno, sch_status_grade = @sch_status_grade, c"& _ 
+            Me._commandCollection(1).CommandText = "INSERT INTO eme_chi_edu_tbl (family_no, fami_pat_no, emergency_pat_no, child_edu_no) SELECT @Origina"& _ 
+                "l_family_no, @Original_fami_pat_no, 2, 2 WHERE NOT EXISTS (SELECT id FROM eme_chi_edu_tbl WHERE (fam"& _ 
+                "ily_no = @Original_family_no) AND (fami_pat_no = @Original_fami_pat_no) AND (emergency_pat_no = 2) A"& _ 
+                "ND (child_edu_no = 2));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"UPDATE eme_chi_edu_tbl SET sch_status_mno = @sch_status_mno, sch_status_grade = @sch_status_grade, c"& _ 
                 "hild_edu_fs_no = @child_edu_fs_no WHERE (family_no = @Original_family_no) AND (fami_pat_no = @Origin"& _ 
                 "al_fami_pat_no) AND (emergency_pat_no = 2) AND (child_edu_no = 2)"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
@@ -5338,7 +5368,10 @@ Namespace moneyDataSetTableAdapters
             Me._commandCollection(0).Parameters.Add("@fami_pat_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(1) = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._commandCollection(1).Connection = Me.Connection
-            Me._commandCollection(1).CommandText = "UPDATE eme_chi_edu_tbl SET sch_status_mno = @sch_status_mno, sch_status_grade = @sch_status_grade, c"& _ 
+            Me._commandCollection(1).CommandText = "INSERT INTO eme_chi_edu_tbl (family_no, fami_pat_no, emergency_pat_no, child_edu_no) SELECT @Origina"& _ 
+                "l_family_no, @Original_fami_pat_no, 2, 3 WHERE NOT EXISTS (SELECT id FROM eme_chi_edu_tbl WHERE (fam"& _ 
+                "ily_no = @Original_family_no) AND (fami_pat_no = @Original_fami_pat_no) AND (emergency_pat_no = 2) A"& _ 
+                "ND (child_edu_no = 3));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"UPDATE eme_chi_edu_tbl SET sch_status_mno = @sch_status_mno, sch_status_grade = @sch_status_grade, c"& _ 
                 "hild_edu_fs_no = @child_edu_fs_no WHERE (family_no = @Original_family_no) AND (fami_pat_no = @Origin"& _ 
                 "al_fami_pat_no) AND (emergency_pat_no = 2) AND (child_edu_no = 3)"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
@@ -5647,7 +5680,10 @@ Namespace moneyDataSetTableAdapters
             Me._commandCollection(0).Parameters.Add("@fami_pat_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(1) = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._commandCollection(1).Connection = Me.Connection
-            Me._commandCollection(1).CommandText = "UPDATE eme_chi_edu_tbl SET sch_status_mno = @sch_status_mno, sch_status_grade = @sch_status_grade, c"& _ 
+            Me._commandCollection(1).CommandText = "INSERT INTO eme_chi_edu_tbl (family_no, fami_pat_no, emergency_pat_no, child_edu_no) SELECT @Origina"& _ 
+                "l_family_no, @Original_fami_pat_no, 2, 4 WHERE NOT EXISTS (SELECT id FROM eme_chi_edu_tbl WHERE (fam"& _ 
+                "ily_no = @Original_family_no) AND (fami_pat_no = @Original_fami_pat_no) AND (emergency_pat_no = 2) A"& _ 
+                "ND (child_edu_no = 4));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"UPDATE eme_chi_edu_tbl SET sch_status_mno = @sch_status_mno, sch_status_grade = @sch_status_grade, c"& _ 
                 "hild_edu_fs_no = @child_edu_fs_no WHERE (family_no = @Original_family_no) AND (fami_pat_no = @Origin"& _ 
                 "al_fami_pat_no) AND (emergency_pat_no = 2) AND (child_edu_no = 4)"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
@@ -5956,7 +5992,10 @@ Namespace moneyDataSetTableAdapters
             Me._commandCollection(0).Parameters.Add("@fami_pat_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(1) = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._commandCollection(1).Connection = Me.Connection
-            Me._commandCollection(1).CommandText = "UPDATE eme_chi_edu_tbl SET sch_status_mno = @sch_status_mno, sch_status_grade = @sch_status_grade, c"& _ 
+            Me._commandCollection(1).CommandText = "INSERT INTO eme_chi_edu_tbl (family_no, fami_pat_no, emergency_pat_no, child_edu_no) SELECT @Origina"& _ 
+                "l_family_no, @Original_fami_pat_no, 2, 5 WHERE NOT EXISTS (SELECT id FROM eme_chi_edu_tbl WHERE (fam"& _ 
+                "ily_no = @Original_family_no) AND (fami_pat_no = @Original_fami_pat_no) AND (emergency_pat_no = 2) A"& _ 
+                "ND (child_edu_no = 5));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"UPDATE eme_chi_edu_tbl SET sch_status_mno = @sch_status_mno, sch_status_grade = @sch_status_grade, c"& _ 
                 "hild_edu_fs_no = @child_edu_fs_no WHERE (family_no = @Original_family_no) AND (fami_pat_no = @Origin"& _ 
                 "al_fami_pat_no) AND (emergency_pat_no = 2) AND (child_edu_no = 5)"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
@@ -6265,7 +6304,10 @@ Namespace moneyDataSetTableAdapters
             Me._commandCollection(0).Parameters.Add("@fami_pat_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(1) = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._commandCollection(1).Connection = Me.Connection
-            Me._commandCollection(1).CommandText = "UPDATE eme_chi_edu_tbl SET sch_status_mno = @sch_status_mno, sch_status_grade = @sch_status_grade, c"& _ 
+            Me._commandCollection(1).CommandText = "INSERT INTO eme_chi_edu_tbl (family_no, fami_pat_no, emergency_pat_no, child_edu_no) SELECT @Origina"& _ 
+                "l_family_no, @Original_fami_pat_no, 2, 6 WHERE NOT EXISTS (SELECT id FROM eme_chi_edu_tbl WHERE (fam"& _ 
+                "ily_no = @Original_family_no) AND (fami_pat_no = @Original_fami_pat_no) AND (emergency_pat_no = 2) A"& _ 
+                "ND (child_edu_no = 6));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"UPDATE eme_chi_edu_tbl SET sch_status_mno = @sch_status_mno, sch_status_grade = @sch_status_grade, c"& _ 
                 "hild_edu_fs_no = @child_edu_fs_no WHERE (family_no = @Original_family_no) AND (fami_pat_no = @Origin"& _ 
                 "al_fami_pat_no) AND (emergency_pat_no = 2) AND (child_edu_no = 6)"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
@@ -6574,7 +6616,10 @@ Namespace moneyDataSetTableAdapters
             Me._commandCollection(0).Parameters.Add("@fami_pat_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(1) = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._commandCollection(1).Connection = Me.Connection
-            Me._commandCollection(1).CommandText = "UPDATE eme_chi_edu_tbl SET sch_status_mno = @sch_status_mno, sch_status_grade = @sch_status_grade, c"& _ 
+            Me._commandCollection(1).CommandText = "INSERT INTO eme_chi_edu_tbl (family_no, fami_pat_no, emergency_pat_no, child_edu_no) SELECT @Origina"& _ 
+                "l_family_no, @Original_fami_pat_no, 2, 7 WHERE NOT EXISTS (SELECT id FROM eme_chi_edu_tbl WHERE (fam"& _ 
+                "ily_no = @Original_family_no) AND (fami_pat_no = @Original_fami_pat_no) AND (emergency_pat_no = 2) A"& _ 
+                "ND (child_edu_no = 7));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"UPDATE eme_chi_edu_tbl SET sch_status_mno = @sch_status_mno, sch_status_grade = @sch_status_grade, c"& _ 
                 "hild_edu_fs_no = @child_edu_fs_no WHERE (family_no = @Original_family_no) AND (fami_pat_no = @Origin"& _ 
                 "al_fami_pat_no) AND (emergency_pat_no = 2) AND (child_edu_no = 7)"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
@@ -6883,7 +6928,10 @@ Namespace moneyDataSetTableAdapters
             Me._commandCollection(0).Parameters.Add("@fami_pat_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(1) = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._commandCollection(1).Connection = Me.Connection
-            Me._commandCollection(1).CommandText = "UPDATE eme_chi_edu_tbl SET sch_status_mno = @sch_status_mno, sch_status_grade = @sch_status_grade, c"& _ 
+            Me._commandCollection(1).CommandText = "INSERT INTO eme_chi_edu_tbl (family_no, fami_pat_no, emergency_pat_no, child_edu_no) SELECT @Origina"& _ 
+                "l_family_no, @Original_fami_pat_no, 2, 8 WHERE NOT EXISTS (SELECT id FROM eme_chi_edu_tbl WHERE (fam"& _ 
+                "ily_no = @Original_family_no) AND (fami_pat_no = @Original_fami_pat_no) AND (emergency_pat_no = 2) A"& _ 
+                "ND (child_edu_no = 8));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"UPDATE eme_chi_edu_tbl SET sch_status_mno = @sch_status_mno, sch_status_grade = @sch_status_grade, c"& _ 
                 "hild_edu_fs_no = @child_edu_fs_no WHERE (family_no = @Original_family_no) AND (fami_pat_no = @Origin"& _ 
                 "al_fami_pat_no) AND (emergency_pat_no = 2) AND (child_edu_no = 8)"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
@@ -7192,7 +7240,10 @@ Namespace moneyDataSetTableAdapters
             Me._commandCollection(0).Parameters.Add("@fami_pat_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(1) = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._commandCollection(1).Connection = Me.Connection
-            Me._commandCollection(1).CommandText = "UPDATE eme_chi_edu_tbl SET sch_status_mno = @sch_status_mno, sch_status_grade = @sch_status_grade, c"& _ 
+            Me._commandCollection(1).CommandText = "INSERT INTO eme_chi_edu_tbl (family_no, fami_pat_no, emergency_pat_no, child_edu_no) SELECT @Origina"& _ 
+                "l_family_no, @Original_fami_pat_no, 3, 1 WHERE NOT EXISTS (SELECT id FROM eme_chi_edu_tbl WHERE (fam"& _ 
+                "ily_no = @Original_family_no) AND (fami_pat_no = @Original_fami_pat_no) AND (emergency_pat_no = 3) A"& _ 
+                "ND (child_edu_no = 1));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"UPDATE eme_chi_edu_tbl SET sch_status_mno = @sch_status_mno, sch_status_grade = @sch_status_grade, c"& _ 
                 "hild_edu_fs_no = @child_edu_fs_no WHERE (family_no = @Original_family_no) AND (fami_pat_no = @Origin"& _ 
                 "al_fami_pat_no) AND (emergency_pat_no = 3) AND (child_edu_no = 1)"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
@@ -7501,7 +7552,10 @@ Namespace moneyDataSetTableAdapters
             Me._commandCollection(0).Parameters.Add("@fami_pat_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(1) = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._commandCollection(1).Connection = Me.Connection
-            Me._commandCollection(1).CommandText = "UPDATE eme_chi_edu_tbl SET sch_status_mno = @sch_status_mno, sch_status_grade = @sch_status_grade, c"& _ 
+            Me._commandCollection(1).CommandText = "INSERT INTO eme_chi_edu_tbl (family_no, fami_pat_no, emergency_pat_no, child_edu_no) SELECT @Origina"& _ 
+                "l_family_no, @Original_fami_pat_no, 3, 2 WHERE NOT EXISTS (SELECT id FROM eme_chi_edu_tbl WHERE (fam"& _ 
+                "ily_no = @Original_family_no) AND (fami_pat_no = @Original_fami_pat_no) AND (emergency_pat_no = 3) A"& _ 
+                "ND (child_edu_no = 2));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"UPDATE eme_chi_edu_tbl SET sch_status_mno = @sch_status_mno, sch_status_grade = @sch_status_grade, c"& _ 
                 "hild_edu_fs_no = @child_edu_fs_no WHERE (family_no = @Original_family_no) AND (fami_pat_no = @Origin"& _ 
                 "al_fami_pat_no) AND (emergency_pat_no = 3) AND (child_edu_no = 2)"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
@@ -7810,7 +7864,10 @@ Namespace moneyDataSetTableAdapters
             Me._commandCollection(0).Parameters.Add("@fami_pat_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(1) = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._commandCollection(1).Connection = Me.Connection
-            Me._commandCollection(1).CommandText = "UPDATE eme_chi_edu_tbl SET sch_status_mno = @sch_status_mno, sch_status_grade = @sch_status_grade, c"& _ 
+            Me._commandCollection(1).CommandText = "INSERT INTO eme_chi_edu_tbl (family_no, fami_pat_no, emergency_pat_no, child_edu_no) SELECT @Origina"& _ 
+                "l_family_no, @Original_fami_pat_no, 3, 3 WHERE NOT EXISTS (SELECT id FROM eme_chi_edu_tbl WHERE (fam"& _ 
+                "ily_no = @Original_family_no) AND (fami_pat_no = @Original_fami_pat_no) AND (emergency_pat_no = 3) A"& _ 
+                "ND (child_edu_no = 3));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"UPDATE eme_chi_edu_tbl SET sch_status_mno = @sch_status_mno, sch_status_grade = @sch_status_grade, c"& _ 
                 "hild_edu_fs_no = @child_edu_fs_no WHERE (family_no = @Original_family_no) AND (fami_pat_no = @Origin"& _ 
                 "al_fami_pat_no) AND (emergency_pat_no = 3) AND (child_edu_no = 3)"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
@@ -8119,7 +8176,10 @@ Namespace moneyDataSetTableAdapters
             Me._commandCollection(0).Parameters.Add("@fami_pat_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(1) = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._commandCollection(1).Connection = Me.Connection
-            Me._commandCollection(1).CommandText = "UPDATE eme_chi_edu_tbl SET sch_status_mno = @sch_status_mno, sch_status_grade = @sch_status_grade, c"& _ 
+            Me._commandCollection(1).CommandText = "INSERT INTO eme_chi_edu_tbl (family_no, fami_pat_no, emergency_pat_no, child_edu_no) SELECT @Origina"& _ 
+                "l_family_no, @Original_fami_pat_no, 3, 4 WHERE NOT EXISTS (SELECT id FROM eme_chi_edu_tbl WHERE (fam"& _ 
+                "ily_no = @Original_family_no) AND (fami_pat_no = @Original_fami_pat_no) AND (emergency_pat_no = 3) A"& _ 
+                "ND (child_edu_no = 4));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"UPDATE eme_chi_edu_tbl SET sch_status_mno = @sch_status_mno, sch_status_grade = @sch_status_grade, c"& _ 
                 "hild_edu_fs_no = @child_edu_fs_no WHERE (family_no = @Original_family_no) AND (fami_pat_no = @Origin"& _ 
                 "al_fami_pat_no) AND (emergency_pat_no = 3) AND (child_edu_no = 4)"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
@@ -8428,7 +8488,10 @@ Namespace moneyDataSetTableAdapters
             Me._commandCollection(0).Parameters.Add("@fami_pat_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(1) = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._commandCollection(1).Connection = Me.Connection
-            Me._commandCollection(1).CommandText = "UPDATE eme_chi_edu_tbl SET sch_status_mno = @sch_status_mno, sch_status_grade = @sch_status_grade, c"& _ 
+            Me._commandCollection(1).CommandText = "INSERT INTO eme_chi_edu_tbl (family_no, fami_pat_no, emergency_pat_no, child_edu_no) SELECT @Origina"& _ 
+                "l_family_no, @Original_fami_pat_no, 3, 5 WHERE NOT EXISTS (SELECT id FROM eme_chi_edu_tbl WHERE (fam"& _ 
+                "ily_no = @Original_family_no) AND (fami_pat_no = @Original_fami_pat_no) AND (emergency_pat_no = 3) A"& _ 
+                "ND (child_edu_no = 5));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"UPDATE eme_chi_edu_tbl SET sch_status_mno = @sch_status_mno, sch_status_grade = @sch_status_grade, c"& _ 
                 "hild_edu_fs_no = @child_edu_fs_no WHERE (family_no = @Original_family_no) AND (fami_pat_no = @Origin"& _ 
                 "al_fami_pat_no) AND (emergency_pat_no = 3) AND (child_edu_no = 5)"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
@@ -8737,7 +8800,10 @@ Namespace moneyDataSetTableAdapters
             Me._commandCollection(0).Parameters.Add("@fami_pat_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(1) = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._commandCollection(1).Connection = Me.Connection
-            Me._commandCollection(1).CommandText = "UPDATE eme_chi_edu_tbl SET sch_status_mno = @sch_status_mno, sch_status_grade = @sch_status_grade, c"& _ 
+            Me._commandCollection(1).CommandText = "INSERT INTO eme_chi_edu_tbl (family_no, fami_pat_no, emergency_pat_no, child_edu_no) SELECT @Origina"& _ 
+                "l_family_no, @Original_fami_pat_no, 3, 6 WHERE NOT EXISTS (SELECT id FROM eme_chi_edu_tbl WHERE (fam"& _ 
+                "ily_no = @Original_family_no) AND (fami_pat_no = @Original_fami_pat_no) AND (emergency_pat_no = 3) A"& _ 
+                "ND (child_edu_no = 6));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"UPDATE eme_chi_edu_tbl SET sch_status_mno = @sch_status_mno, sch_status_grade = @sch_status_grade, c"& _ 
                 "hild_edu_fs_no = @child_edu_fs_no WHERE (family_no = @Original_family_no) AND (fami_pat_no = @Origin"& _ 
                 "al_fami_pat_no) AND (emergency_pat_no = 3) AND (child_edu_no = 6)"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
@@ -9046,7 +9112,10 @@ Namespace moneyDataSetTableAdapters
             Me._commandCollection(0).Parameters.Add("@fami_pat_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(1) = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._commandCollection(1).Connection = Me.Connection
-            Me._commandCollection(1).CommandText = "UPDATE eme_chi_edu_tbl SET sch_status_mno = @sch_status_mno, sch_status_grade = @sch_status_grade, c"& _ 
+            Me._commandCollection(1).CommandText = "INSERT INTO eme_chi_edu_tbl (family_no, fami_pat_no, emergency_pat_no, child_edu_no) SELECT @Origina"& _ 
+                "l_family_no, @Original_fami_pat_no, 3, 7 WHERE NOT EXISTS (SELECT id FROM eme_chi_edu_tbl WHERE (fam"& _ 
+                "ily_no = @Original_family_no) AND (fami_pat_no = @Original_fami_pat_no) AND (emergency_pat_no = 3) A"& _ 
+                "ND (child_edu_no = 7));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"UPDATE eme_chi_edu_tbl SET sch_status_mno = @sch_status_mno, sch_status_grade = @sch_status_grade, c"& _ 
                 "hild_edu_fs_no = @child_edu_fs_no WHERE (family_no = @Original_family_no) AND (fami_pat_no = @Origin"& _ 
                 "al_fami_pat_no) AND (emergency_pat_no = 3) AND (child_edu_no = 7)"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
@@ -9355,7 +9424,10 @@ Namespace moneyDataSetTableAdapters
             Me._commandCollection(0).Parameters.Add("@fami_pat_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(1) = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._commandCollection(1).Connection = Me.Connection
-            Me._commandCollection(1).CommandText = "UPDATE eme_chi_edu_tbl SET sch_status_mno = @sch_status_mno, sch_status_grade = @sch_status_grade, c"& _ 
+            Me._commandCollection(1).CommandText = "INSERT INTO eme_chi_edu_tbl (family_no, fami_pat_no, emergency_pat_no, child_edu_no) SELECT @Origina"& _ 
+                "l_family_no, @Original_fami_pat_no, 3, 8 WHERE NOT EXISTS (SELECT id FROM eme_chi_edu_tbl WHERE (fam"& _ 
+                "ily_no = @Original_family_no) AND (fami_pat_no = @Original_fami_pat_no) AND (emergency_pat_no = 3) A"& _ 
+                "ND (child_edu_no = 8));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"UPDATE eme_chi_edu_tbl SET sch_status_mno = @sch_status_mno, sch_status_grade = @sch_status_grade, c"& _ 
                 "hild_edu_fs_no = @child_edu_fs_no WHERE (family_no = @Original_family_no) AND (fami_pat_no = @Origin"& _ 
                 "al_fami_pat_no) AND (emergency_pat_no = 3) AND (child_edu_no = 8)"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
@@ -9664,7 +9736,10 @@ Namespace moneyDataSetTableAdapters
             Me._commandCollection(0).Parameters.Add("@fami_pat_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(1) = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._commandCollection(1).Connection = Me.Connection
-            Me._commandCollection(1).CommandText = "UPDATE eme_chi_edu_tbl SET sch_status_mno = @sch_status_mno, sch_status_grade = @sch_status_grade, c"& _ 
+            Me._commandCollection(1).CommandText = "INSERT INTO eme_chi_edu_tbl (family_no, fami_pat_no, emergency_pat_no, child_edu_no) SELECT @Origina"& _ 
+                "l_family_no, @Original_fami_pat_no, 4, 1 WHERE NOT EXISTS (SELECT id FROM eme_chi_edu_tbl WHERE (fam"& _ 
+                "ily_no = @Original_family_no) AND (fami_pat_no = @Original_fami_pat_no) AND (emergency_pat_no = 4) A"& _ 
+                "ND (child_edu_no = 1));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"UPDATE eme_chi_edu_tbl SET sch_status_mno = @sch_status_mno, sch_status_grade = @sch_status_grade, c"& _ 
                 "hild_edu_fs_no = @child_edu_fs_no WHERE (family_no = @Original_family_no) AND (fami_pat_no = @Origin"& _ 
                 "al_fami_pat_no) AND (emergency_pat_no = 4) AND (child_edu_no = 1)"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
@@ -9973,7 +10048,10 @@ Namespace moneyDataSetTableAdapters
             Me._commandCollection(0).Parameters.Add("@fami_pat_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(1) = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._commandCollection(1).Connection = Me.Connection
-            Me._commandCollection(1).CommandText = "UPDATE eme_chi_edu_tbl SET sch_status_mno = @sch_status_mno, sch_status_grade = @sch_status_grade, c"& _ 
+            Me._commandCollection(1).CommandText = "INSERT INTO eme_chi_edu_tbl (family_no, fami_pat_no, emergency_pat_no, child_edu_no) SELECT @Origina"& _ 
+                "l_family_no, @Original_fami_pat_no, 4, 2 WHERE NOT EXISTS (SELECT id FROM eme_chi_edu_tbl WHERE (fam"& _ 
+                "ily_no = @Original_family_no) AND (fami_pat_no = @Original_fami_pat_no) AND (emergency_pat_no = 4) A"& _ 
+                "ND (child_edu_no = 2));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"UPDATE eme_chi_edu_tbl SET sch_status_mno = @sch_status_mno, sch_status_grade = @sch_status_grade, c"& _ 
                 "hild_edu_fs_no = @child_edu_fs_no WHERE (family_no = @Original_family_no) AND (fami_pat_no = @Origin"& _ 
                 "al_fami_pat_no) AND (emergency_pat_no = 4) AND (child_edu_no = 2)"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
@@ -10282,7 +10360,10 @@ Namespace moneyDataSetTableAdapters
             Me._commandCollection(0).Parameters.Add("@fami_pat_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(1) = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._commandCollection(1).Connection = Me.Connection
-            Me._commandCollection(1).CommandText = "UPDATE eme_chi_edu_tbl SET sch_status_mno = @sch_status_mno, sch_status_grade = @sch_status_grade, c"& _ 
+            Me._commandCollection(1).CommandText = "INSERT INTO eme_chi_edu_tbl (family_no, fami_pat_no, emergency_pat_no, child_edu_no) SELECT @Origina"& _ 
+                "l_family_no, @Original_fami_pat_no, 4, 3 WHERE NOT EXISTS (SELECT id FROM eme_chi_edu_tbl WHERE (fam"& _ 
+                "ily_no = @Original_family_no) AND (fami_pat_no = @Original_fami_pat_no) AND (emergency_pat_no = 4) A"& _ 
+                "ND (child_edu_no = 3));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"UPDATE eme_chi_edu_tbl SET sch_status_mno = @sch_status_mno, sch_status_grade = @sch_status_grade, c"& _ 
                 "hild_edu_fs_no = @child_edu_fs_no WHERE (family_no = @Original_family_no) AND (fami_pat_no = @Origin"& _ 
                 "al_fami_pat_no) AND (emergency_pat_no = 4) AND (child_edu_no = 3)"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
@@ -10591,7 +10672,10 @@ Namespace moneyDataSetTableAdapters
             Me._commandCollection(0).Parameters.Add("@fami_pat_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(1) = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._commandCollection(1).Connection = Me.Connection
-            Me._commandCollection(1).CommandText = "UPDATE eme_chi_edu_tbl SET sch_status_mno = @sch_status_mno, sch_status_grade = @sch_status_grade, c"& _ 
+            Me._commandCollection(1).CommandText = "INSERT INTO eme_chi_edu_tbl (family_no, fami_pat_no, emergency_pat_no, child_edu_no) SELECT @Origina"& _ 
+                "l_family_no, @Original_fami_pat_no, 4, 4 WHERE NOT EXISTS (SELECT id FROM eme_chi_edu_tbl WHERE (fam"& _ 
+                "ily_no = @Original_family_no) AND (fami_pat_no = @Original_fami_pat_no) AND (emergency_pat_no = 4) A"& _ 
+                "ND (child_edu_no = 4));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"UPDATE eme_chi_edu_tbl SET sch_status_mno = @sch_status_mno, sch_status_grade = @sch_status_grade, c"& _ 
                 "hild_edu_fs_no = @child_edu_fs_no WHERE (family_no = @Original_family_no) AND (fami_pat_no = @Origin"& _ 
                 "al_fami_pat_no) AND (emergency_pat_no = 4) AND (child_edu_no = 4)"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
@@ -10900,7 +10984,10 @@ Namespace moneyDataSetTableAdapters
             Me._commandCollection(0).Parameters.Add("@fami_pat_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(1) = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._commandCollection(1).Connection = Me.Connection
-            Me._commandCollection(1).CommandText = "UPDATE eme_chi_edu_tbl SET sch_status_mno = @sch_status_mno, sch_status_grade = @sch_status_grade, c"& _ 
+            Me._commandCollection(1).CommandText = "INSERT INTO eme_chi_edu_tbl (family_no, fami_pat_no, emergency_pat_no, child_edu_no) SELECT @Origina"& _ 
+                "l_family_no, @Original_fami_pat_no, 4, 5 WHERE NOT EXISTS (SELECT id FROM eme_chi_edu_tbl WHERE (fam"& _ 
+                "ily_no = @Original_family_no) AND (fami_pat_no = @Original_fami_pat_no) AND (emergency_pat_no = 4) A"& _ 
+                "ND (child_edu_no = 5));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"UPDATE eme_chi_edu_tbl SET sch_status_mno = @sch_status_mno, sch_status_grade = @sch_status_grade, c"& _ 
                 "hild_edu_fs_no = @child_edu_fs_no WHERE (family_no = @Original_family_no) AND (fami_pat_no = @Origin"& _ 
                 "al_fami_pat_no) AND (emergency_pat_no = 4) AND (child_edu_no = 5)"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
@@ -11209,7 +11296,10 @@ Namespace moneyDataSetTableAdapters
             Me._commandCollection(0).Parameters.Add("@fami_pat_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(1) = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._commandCollection(1).Connection = Me.Connection
-            Me._commandCollection(1).CommandText = "UPDATE eme_chi_edu_tbl SET sch_status_mno = @sch_status_mno, sch_status_grade = @sch_status_grade, c"& _ 
+            Me._commandCollection(1).CommandText = "INSERT INTO eme_chi_edu_tbl (family_no, fami_pat_no, emergency_pat_no, child_edu_no) SELECT @Origina"& _ 
+                "l_family_no, @Original_fami_pat_no, 4, 6 WHERE NOT EXISTS (SELECT id FROM eme_chi_edu_tbl WHERE (fam"& _ 
+                "ily_no = @Original_family_no) AND (fami_pat_no = @Original_fami_pat_no) AND (emergency_pat_no = 4) A"& _ 
+                "ND (child_edu_no = 6));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"UPDATE eme_chi_edu_tbl SET sch_status_mno = @sch_status_mno, sch_status_grade = @sch_status_grade, c"& _ 
                 "hild_edu_fs_no = @child_edu_fs_no WHERE (family_no = @Original_family_no) AND (fami_pat_no = @Origin"& _ 
                 "al_fami_pat_no) AND (emergency_pat_no = 4) AND (child_edu_no = 6)"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
@@ -11518,7 +11608,10 @@ Namespace moneyDataSetTableAdapters
             Me._commandCollection(0).Parameters.Add("@fami_pat_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(1) = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._commandCollection(1).Connection = Me.Connection
-            Me._commandCollection(1).CommandText = "UPDATE eme_chi_edu_tbl SET sch_status_mno = @sch_status_mno, sch_status_grade = @sch_status_grade, c"& _ 
+            Me._commandCollection(1).CommandText = "INSERT INTO eme_chi_edu_tbl (family_no, fami_pat_no, emergency_pat_no, child_edu_no) SELECT @Origina"& _ 
+                "l_family_no, @Original_fami_pat_no, 4, 7 WHERE NOT EXISTS (SELECT id FROM eme_chi_edu_tbl WHERE (fam"& _ 
+                "ily_no = @Original_family_no) AND (fami_pat_no = @Original_fami_pat_no) AND (emergency_pat_no = 4) A"& _ 
+                "ND (child_edu_no = 7));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"UPDATE eme_chi_edu_tbl SET sch_status_mno = @sch_status_mno, sch_status_grade = @sch_status_grade, c"& _ 
                 "hild_edu_fs_no = @child_edu_fs_no WHERE (family_no = @Original_family_no) AND (fami_pat_no = @Origin"& _ 
                 "al_fami_pat_no) AND (emergency_pat_no = 4) AND (child_edu_no = 7)"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
