@@ -3068,7 +3068,6 @@ Partial Class Form1
         Me.chi_edu_area_mno3.Name = "chi_edu_area_mno3"
         Me.chi_edu_area_mno3.Size = New System.Drawing.Size(100, 20)
         Me.chi_edu_area_mno3.TabIndex = 0
-        Me.chi_edu_area_mno3.ValueMember = "area_name"
         '
         'chi_edu_area_label3
         '
@@ -3089,7 +3088,6 @@ Partial Class Form1
         Me.chi_edu_study_mno3.Name = "chi_edu_study_mno3"
         Me.chi_edu_study_mno3.Size = New System.Drawing.Size(100, 20)
         Me.chi_edu_study_mno3.TabIndex = 2
-        Me.chi_edu_study_mno3.ValueMember = "study_name"
         '
         'chi_edu_colleges_label3
         '
@@ -3110,7 +3108,6 @@ Partial Class Form1
         Me.chi_edu_college_mno3.Name = "chi_edu_college_mno3"
         Me.chi_edu_college_mno3.Size = New System.Drawing.Size(100, 20)
         Me.chi_edu_college_mno3.TabIndex = 4
-        Me.chi_edu_college_mno3.ValueMember = "collenge_name"
         '
         'chi_edu_high_school_mno3
         '
@@ -3122,7 +3119,6 @@ Partial Class Form1
         Me.chi_edu_high_school_mno3.Name = "chi_edu_high_school_mno3"
         Me.chi_edu_high_school_mno3.Size = New System.Drawing.Size(100, 20)
         Me.chi_edu_high_school_mno3.TabIndex = 5
-        Me.chi_edu_high_school_mno3.ValueMember = "school_name"
         '
         'chi_edu_mid_school_mno3
         '
@@ -3134,7 +3130,6 @@ Partial Class Form1
         Me.chi_edu_mid_school_mno3.Name = "chi_edu_mid_school_mno3"
         Me.chi_edu_mid_school_mno3.Size = New System.Drawing.Size(100, 20)
         Me.chi_edu_mid_school_mno3.TabIndex = 6
-        Me.chi_edu_mid_school_mno3.ValueMember = "school_name"
         '
         'chi_edu_ele_school_mno3
         '
@@ -3146,7 +3141,6 @@ Partial Class Form1
         Me.chi_edu_ele_school_mno3.Name = "chi_edu_ele_school_mno3"
         Me.chi_edu_ele_school_mno3.Size = New System.Drawing.Size(100, 20)
         Me.chi_edu_ele_school_mno3.TabIndex = 7
-        Me.chi_edu_ele_school_mno3.ValueMember = "school_name"
         '
         'chi_edu_kind_school_mno3
         '
@@ -3158,7 +3152,6 @@ Partial Class Form1
         Me.chi_edu_kind_school_mno3.Name = "chi_edu_kind_school_mno3"
         Me.chi_edu_kind_school_mno3.Size = New System.Drawing.Size(100, 20)
         Me.chi_edu_kind_school_mno3.TabIndex = 8
-        Me.chi_edu_kind_school_mno3.ValueMember = "school_name"
         '
         'chi_edu_school_type_label3
         '
@@ -3549,7 +3542,6 @@ Partial Class Form1
         Me.chi_edu_area_mno1.Name = "chi_edu_area_mno1"
         Me.chi_edu_area_mno1.Size = New System.Drawing.Size(100, 20)
         Me.chi_edu_area_mno1.TabIndex = 0
-        Me.chi_edu_area_mno1.ValueMember = "area_name"
         '
         'chi_edu_area_label1
         '
@@ -3570,7 +3562,6 @@ Partial Class Form1
         Me.chi_edu_study_mno1.Name = "chi_edu_study_mno1"
         Me.chi_edu_study_mno1.Size = New System.Drawing.Size(100, 20)
         Me.chi_edu_study_mno1.TabIndex = 2
-        Me.chi_edu_study_mno1.ValueMember = "study_name"
         '
         'chi_edu_colleges_label1
         '
@@ -3591,7 +3582,6 @@ Partial Class Form1
         Me.chi_edu_college_mno1.Name = "chi_edu_college_mno1"
         Me.chi_edu_college_mno1.Size = New System.Drawing.Size(100, 20)
         Me.chi_edu_college_mno1.TabIndex = 4
-        Me.chi_edu_college_mno1.ValueMember = "collenge_name"
         '
         'chi_edu_high_school_mno1
         '
@@ -3603,7 +3593,6 @@ Partial Class Form1
         Me.chi_edu_high_school_mno1.Name = "chi_edu_high_school_mno1"
         Me.chi_edu_high_school_mno1.Size = New System.Drawing.Size(100, 20)
         Me.chi_edu_high_school_mno1.TabIndex = 5
-        Me.chi_edu_high_school_mno1.ValueMember = "school_name"
         '
         'chi_edu_mid_school_mno1
         '
@@ -3615,7 +3604,6 @@ Partial Class Form1
         Me.chi_edu_mid_school_mno1.Name = "chi_edu_mid_school_mno1"
         Me.chi_edu_mid_school_mno1.Size = New System.Drawing.Size(100, 20)
         Me.chi_edu_mid_school_mno1.TabIndex = 6
-        Me.chi_edu_mid_school_mno1.ValueMember = "school_name"
         '
         'chi_edu_ele_school_mno1
         '
@@ -3627,7 +3615,6 @@ Partial Class Form1
         Me.chi_edu_ele_school_mno1.Name = "chi_edu_ele_school_mno1"
         Me.chi_edu_ele_school_mno1.Size = New System.Drawing.Size(100, 20)
         Me.chi_edu_ele_school_mno1.TabIndex = 7
-        Me.chi_edu_ele_school_mno1.ValueMember = "school_name"
         '
         'chi_edu_kind_school_mno1
         '
@@ -3639,7 +3626,6 @@ Partial Class Form1
         Me.chi_edu_kind_school_mno1.Name = "chi_edu_kind_school_mno1"
         Me.chi_edu_kind_school_mno1.Size = New System.Drawing.Size(100, 20)
         Me.chi_edu_kind_school_mno1.TabIndex = 8
-        Me.chi_edu_kind_school_mno1.ValueMember = "school_name"
         '
         'chi_edu_school_type_label1
         '
@@ -3849,7 +3835,6 @@ Partial Class Form1
         Me.chi_edu_area_mno2.Name = "chi_edu_area_mno2"
         Me.chi_edu_area_mno2.Size = New System.Drawing.Size(100, 20)
         Me.chi_edu_area_mno2.TabIndex = 0
-        Me.chi_edu_area_mno2.ValueMember = "area_name"
         '
         'chi_edu_area_label2
         '
@@ -3870,7 +3855,6 @@ Partial Class Form1
         Me.chi_edu_study_mno2.Name = "chi_edu_study_mno2"
         Me.chi_edu_study_mno2.Size = New System.Drawing.Size(100, 20)
         Me.chi_edu_study_mno2.TabIndex = 2
-        Me.chi_edu_study_mno2.ValueMember = "study_name"
         '
         'chi_edu_colleges_label2
         '
@@ -3891,7 +3875,6 @@ Partial Class Form1
         Me.chi_edu_college_mno2.Name = "chi_edu_college_mno2"
         Me.chi_edu_college_mno2.Size = New System.Drawing.Size(100, 20)
         Me.chi_edu_college_mno2.TabIndex = 4
-        Me.chi_edu_college_mno2.ValueMember = "collenge_name"
         '
         'chi_edu_high_school_mno2
         '
@@ -3903,7 +3886,6 @@ Partial Class Form1
         Me.chi_edu_high_school_mno2.Name = "chi_edu_high_school_mno2"
         Me.chi_edu_high_school_mno2.Size = New System.Drawing.Size(100, 20)
         Me.chi_edu_high_school_mno2.TabIndex = 5
-        Me.chi_edu_high_school_mno2.ValueMember = "school_name"
         '
         'chi_edu_mid_school_mno2
         '
@@ -3915,7 +3897,6 @@ Partial Class Form1
         Me.chi_edu_mid_school_mno2.Name = "chi_edu_mid_school_mno2"
         Me.chi_edu_mid_school_mno2.Size = New System.Drawing.Size(100, 20)
         Me.chi_edu_mid_school_mno2.TabIndex = 6
-        Me.chi_edu_mid_school_mno2.ValueMember = "school_name"
         '
         'chi_edu_ele_school_mno2
         '
@@ -3927,7 +3908,6 @@ Partial Class Form1
         Me.chi_edu_ele_school_mno2.Name = "chi_edu_ele_school_mno2"
         Me.chi_edu_ele_school_mno2.Size = New System.Drawing.Size(100, 20)
         Me.chi_edu_ele_school_mno2.TabIndex = 7
-        Me.chi_edu_ele_school_mno2.ValueMember = "school_name"
         '
         'chi_edu_kind_school_mno2
         '
@@ -3939,7 +3919,6 @@ Partial Class Form1
         Me.chi_edu_kind_school_mno2.Name = "chi_edu_kind_school_mno2"
         Me.chi_edu_kind_school_mno2.Size = New System.Drawing.Size(100, 20)
         Me.chi_edu_kind_school_mno2.TabIndex = 8
-        Me.chi_edu_kind_school_mno2.ValueMember = "school_name"
         '
         'chi_edu_school_type_label2
         '
@@ -4531,7 +4510,6 @@ Partial Class Form1
         Me.chi_edu_area_mno4.Name = "chi_edu_area_mno4"
         Me.chi_edu_area_mno4.Size = New System.Drawing.Size(100, 20)
         Me.chi_edu_area_mno4.TabIndex = 0
-        Me.chi_edu_area_mno4.ValueMember = "area_name"
         '
         'chi_edu_area_label4
         '
@@ -4552,7 +4530,6 @@ Partial Class Form1
         Me.chi_edu_study_mno4.Name = "chi_edu_study_mno4"
         Me.chi_edu_study_mno4.Size = New System.Drawing.Size(100, 20)
         Me.chi_edu_study_mno4.TabIndex = 2
-        Me.chi_edu_study_mno4.ValueMember = "study_name"
         '
         'chi_edu_colleges_label4
         '
@@ -4573,7 +4550,6 @@ Partial Class Form1
         Me.chi_edu_college_mno4.Name = "chi_edu_college_mno4"
         Me.chi_edu_college_mno4.Size = New System.Drawing.Size(100, 20)
         Me.chi_edu_college_mno4.TabIndex = 4
-        Me.chi_edu_college_mno4.ValueMember = "collenge_name"
         '
         'chi_edu_high_school_mno4
         '
@@ -4585,7 +4561,6 @@ Partial Class Form1
         Me.chi_edu_high_school_mno4.Name = "chi_edu_high_school_mno4"
         Me.chi_edu_high_school_mno4.Size = New System.Drawing.Size(100, 20)
         Me.chi_edu_high_school_mno4.TabIndex = 5
-        Me.chi_edu_high_school_mno4.ValueMember = "school_name"
         '
         'chi_edu_mid_school_mno4
         '
@@ -4597,7 +4572,6 @@ Partial Class Form1
         Me.chi_edu_mid_school_mno4.Name = "chi_edu_mid_school_mno4"
         Me.chi_edu_mid_school_mno4.Size = New System.Drawing.Size(100, 20)
         Me.chi_edu_mid_school_mno4.TabIndex = 6
-        Me.chi_edu_mid_school_mno4.ValueMember = "school_name"
         '
         'chi_edu_ele_school_mno4
         '
@@ -4609,7 +4583,6 @@ Partial Class Form1
         Me.chi_edu_ele_school_mno4.Name = "chi_edu_ele_school_mno4"
         Me.chi_edu_ele_school_mno4.Size = New System.Drawing.Size(100, 20)
         Me.chi_edu_ele_school_mno4.TabIndex = 7
-        Me.chi_edu_ele_school_mno4.ValueMember = "school_name"
         '
         'chi_edu_kind_school_mno4
         '
@@ -4621,7 +4594,6 @@ Partial Class Form1
         Me.chi_edu_kind_school_mno4.Name = "chi_edu_kind_school_mno4"
         Me.chi_edu_kind_school_mno4.Size = New System.Drawing.Size(100, 20)
         Me.chi_edu_kind_school_mno4.TabIndex = 8
-        Me.chi_edu_kind_school_mno4.ValueMember = "school_name"
         '
         'chi_edu_school_type_label4
         '
@@ -5022,7 +4994,6 @@ Partial Class Form1
         Me.chi_edu_area_mno5.Name = "chi_edu_area_mno5"
         Me.chi_edu_area_mno5.Size = New System.Drawing.Size(100, 20)
         Me.chi_edu_area_mno5.TabIndex = 0
-        Me.chi_edu_area_mno5.ValueMember = "area_name"
         '
         'chi_edu_area_label5
         '
@@ -5043,7 +5014,6 @@ Partial Class Form1
         Me.chi_edu_study_mno5.Name = "chi_edu_study_mno5"
         Me.chi_edu_study_mno5.Size = New System.Drawing.Size(100, 20)
         Me.chi_edu_study_mno5.TabIndex = 2
-        Me.chi_edu_study_mno5.ValueMember = "study_name"
         '
         'chi_edu_colleges_label5
         '
@@ -5064,7 +5034,6 @@ Partial Class Form1
         Me.chi_edu_college_mno5.Name = "chi_edu_college_mno5"
         Me.chi_edu_college_mno5.Size = New System.Drawing.Size(100, 20)
         Me.chi_edu_college_mno5.TabIndex = 4
-        Me.chi_edu_college_mno5.ValueMember = "collenge_name"
         '
         'chi_edu_high_school_mno5
         '
@@ -5076,7 +5045,6 @@ Partial Class Form1
         Me.chi_edu_high_school_mno5.Name = "chi_edu_high_school_mno5"
         Me.chi_edu_high_school_mno5.Size = New System.Drawing.Size(100, 20)
         Me.chi_edu_high_school_mno5.TabIndex = 5
-        Me.chi_edu_high_school_mno5.ValueMember = "school_name"
         '
         'chi_edu_mid_school_mno5
         '
@@ -5088,7 +5056,6 @@ Partial Class Form1
         Me.chi_edu_mid_school_mno5.Name = "chi_edu_mid_school_mno5"
         Me.chi_edu_mid_school_mno5.Size = New System.Drawing.Size(100, 20)
         Me.chi_edu_mid_school_mno5.TabIndex = 6
-        Me.chi_edu_mid_school_mno5.ValueMember = "school_name"
         '
         'chi_edu_ele_school_mno5
         '
@@ -5100,7 +5067,6 @@ Partial Class Form1
         Me.chi_edu_ele_school_mno5.Name = "chi_edu_ele_school_mno5"
         Me.chi_edu_ele_school_mno5.Size = New System.Drawing.Size(100, 20)
         Me.chi_edu_ele_school_mno5.TabIndex = 7
-        Me.chi_edu_ele_school_mno5.ValueMember = "school_name"
         '
         'chi_edu_kind_school_mno5
         '
@@ -5112,7 +5078,6 @@ Partial Class Form1
         Me.chi_edu_kind_school_mno5.Name = "chi_edu_kind_school_mno5"
         Me.chi_edu_kind_school_mno5.Size = New System.Drawing.Size(100, 20)
         Me.chi_edu_kind_school_mno5.TabIndex = 8
-        Me.chi_edu_kind_school_mno5.ValueMember = "school_name"
         '
         'chi_edu_school_type_label5
         '
@@ -5513,7 +5478,6 @@ Partial Class Form1
         Me.chi_edu_area_mno6.Name = "chi_edu_area_mno6"
         Me.chi_edu_area_mno6.Size = New System.Drawing.Size(100, 20)
         Me.chi_edu_area_mno6.TabIndex = 0
-        Me.chi_edu_area_mno6.ValueMember = "area_name"
         '
         'chi_edu_area_label6
         '
@@ -5543,7 +5507,6 @@ Partial Class Form1
         Me.chi_edu_study_mno6.Name = "chi_edu_study_mno6"
         Me.chi_edu_study_mno6.Size = New System.Drawing.Size(100, 20)
         Me.chi_edu_study_mno6.TabIndex = 3
-        Me.chi_edu_study_mno6.ValueMember = "study_name"
         '
         'chi_edu_college_mno6
         '
@@ -5555,7 +5518,6 @@ Partial Class Form1
         Me.chi_edu_college_mno6.Name = "chi_edu_college_mno6"
         Me.chi_edu_college_mno6.Size = New System.Drawing.Size(100, 20)
         Me.chi_edu_college_mno6.TabIndex = 4
-        Me.chi_edu_college_mno6.ValueMember = "collenge_name"
         '
         'chi_edu_high_school_mno6
         '
@@ -5567,7 +5529,6 @@ Partial Class Form1
         Me.chi_edu_high_school_mno6.Name = "chi_edu_high_school_mno6"
         Me.chi_edu_high_school_mno6.Size = New System.Drawing.Size(100, 20)
         Me.chi_edu_high_school_mno6.TabIndex = 5
-        Me.chi_edu_high_school_mno6.ValueMember = "school_name"
         '
         'chi_edu_mid_school_mno6
         '
@@ -5579,7 +5540,6 @@ Partial Class Form1
         Me.chi_edu_mid_school_mno6.Name = "chi_edu_mid_school_mno6"
         Me.chi_edu_mid_school_mno6.Size = New System.Drawing.Size(100, 20)
         Me.chi_edu_mid_school_mno6.TabIndex = 6
-        Me.chi_edu_mid_school_mno6.ValueMember = "school_name"
         '
         'chi_edu_ele_school_mno6
         '
@@ -5591,7 +5551,6 @@ Partial Class Form1
         Me.chi_edu_ele_school_mno6.Name = "chi_edu_ele_school_mno6"
         Me.chi_edu_ele_school_mno6.Size = New System.Drawing.Size(100, 20)
         Me.chi_edu_ele_school_mno6.TabIndex = 7
-        Me.chi_edu_ele_school_mno6.ValueMember = "school_name"
         '
         'chi_edu_kind_school_mno6
         '
@@ -5603,7 +5562,6 @@ Partial Class Form1
         Me.chi_edu_kind_school_mno6.Name = "chi_edu_kind_school_mno6"
         Me.chi_edu_kind_school_mno6.Size = New System.Drawing.Size(100, 20)
         Me.chi_edu_kind_school_mno6.TabIndex = 8
-        Me.chi_edu_kind_school_mno6.ValueMember = "school_name"
         '
         'chi_edu_school_type_label6
         '
@@ -6004,7 +5962,6 @@ Partial Class Form1
         Me.chi_edu_area_mno7.Name = "chi_edu_area_mno7"
         Me.chi_edu_area_mno7.Size = New System.Drawing.Size(100, 20)
         Me.chi_edu_area_mno7.TabIndex = 0
-        Me.chi_edu_area_mno7.ValueMember = "area_name"
         '
         'chi_edu_area_label7
         '
@@ -6025,7 +5982,6 @@ Partial Class Form1
         Me.chi_edu_study_mno7.Name = "chi_edu_study_mno7"
         Me.chi_edu_study_mno7.Size = New System.Drawing.Size(100, 20)
         Me.chi_edu_study_mno7.TabIndex = 2
-        Me.chi_edu_study_mno7.ValueMember = "study_name"
         '
         'chi_edu_colleges_label7
         '
@@ -6046,7 +6002,6 @@ Partial Class Form1
         Me.chi_edu_college_mno7.Name = "chi_edu_college_mno7"
         Me.chi_edu_college_mno7.Size = New System.Drawing.Size(100, 20)
         Me.chi_edu_college_mno7.TabIndex = 4
-        Me.chi_edu_college_mno7.ValueMember = "collenge_name"
         '
         'chi_edu_high_school_mno7
         '
@@ -6058,7 +6013,6 @@ Partial Class Form1
         Me.chi_edu_high_school_mno7.Name = "chi_edu_high_school_mno7"
         Me.chi_edu_high_school_mno7.Size = New System.Drawing.Size(100, 20)
         Me.chi_edu_high_school_mno7.TabIndex = 5
-        Me.chi_edu_high_school_mno7.ValueMember = "school_name"
         '
         'chi_edu_mid_school_mno7
         '
@@ -6070,7 +6024,6 @@ Partial Class Form1
         Me.chi_edu_mid_school_mno7.Name = "chi_edu_mid_school_mno7"
         Me.chi_edu_mid_school_mno7.Size = New System.Drawing.Size(100, 20)
         Me.chi_edu_mid_school_mno7.TabIndex = 6
-        Me.chi_edu_mid_school_mno7.ValueMember = "school_name"
         '
         'chi_edu_ele_school_mno7
         '
@@ -6082,7 +6035,6 @@ Partial Class Form1
         Me.chi_edu_ele_school_mno7.Name = "chi_edu_ele_school_mno7"
         Me.chi_edu_ele_school_mno7.Size = New System.Drawing.Size(100, 20)
         Me.chi_edu_ele_school_mno7.TabIndex = 7
-        Me.chi_edu_ele_school_mno7.ValueMember = "school_name"
         '
         'chi_edu_kind_school_mno7
         '
@@ -6094,7 +6046,6 @@ Partial Class Form1
         Me.chi_edu_kind_school_mno7.Name = "chi_edu_kind_school_mno7"
         Me.chi_edu_kind_school_mno7.Size = New System.Drawing.Size(100, 20)
         Me.chi_edu_kind_school_mno7.TabIndex = 8
-        Me.chi_edu_kind_school_mno7.ValueMember = "school_name"
         '
         'chi_edu_school_type_label7
         '
@@ -6495,7 +6446,6 @@ Partial Class Form1
         Me.chi_edu_area_mno8.Name = "chi_edu_area_mno8"
         Me.chi_edu_area_mno8.Size = New System.Drawing.Size(100, 20)
         Me.chi_edu_area_mno8.TabIndex = 0
-        Me.chi_edu_area_mno8.ValueMember = "area_name"
         '
         'chi_edu_area_label8
         '
@@ -6525,7 +6475,6 @@ Partial Class Form1
         Me.chi_edu_study_mno8.Name = "chi_edu_study_mno8"
         Me.chi_edu_study_mno8.Size = New System.Drawing.Size(100, 20)
         Me.chi_edu_study_mno8.TabIndex = 3
-        Me.chi_edu_study_mno8.ValueMember = "study_name"
         '
         'chi_edu_college_mno8
         '
@@ -6537,7 +6486,6 @@ Partial Class Form1
         Me.chi_edu_college_mno8.Name = "chi_edu_college_mno8"
         Me.chi_edu_college_mno8.Size = New System.Drawing.Size(100, 20)
         Me.chi_edu_college_mno8.TabIndex = 4
-        Me.chi_edu_college_mno8.ValueMember = "collenge_name"
         '
         'chi_edu_high_school_mno8
         '
@@ -6549,7 +6497,6 @@ Partial Class Form1
         Me.chi_edu_high_school_mno8.Name = "chi_edu_high_school_mno8"
         Me.chi_edu_high_school_mno8.Size = New System.Drawing.Size(100, 20)
         Me.chi_edu_high_school_mno8.TabIndex = 5
-        Me.chi_edu_high_school_mno8.ValueMember = "school_name"
         '
         'chi_edu_mid_school_mno8
         '
@@ -6561,7 +6508,6 @@ Partial Class Form1
         Me.chi_edu_mid_school_mno8.Name = "chi_edu_mid_school_mno8"
         Me.chi_edu_mid_school_mno8.Size = New System.Drawing.Size(100, 20)
         Me.chi_edu_mid_school_mno8.TabIndex = 6
-        Me.chi_edu_mid_school_mno8.ValueMember = "school_name"
         '
         'chi_edu_ele_school_mno8
         '
@@ -6573,7 +6519,6 @@ Partial Class Form1
         Me.chi_edu_ele_school_mno8.Name = "chi_edu_ele_school_mno8"
         Me.chi_edu_ele_school_mno8.Size = New System.Drawing.Size(100, 20)
         Me.chi_edu_ele_school_mno8.TabIndex = 7
-        Me.chi_edu_ele_school_mno8.ValueMember = "school_name"
         '
         'chi_edu_kind_school_mno8
         '
@@ -6585,7 +6530,6 @@ Partial Class Form1
         Me.chi_edu_kind_school_mno8.Name = "chi_edu_kind_school_mno8"
         Me.chi_edu_kind_school_mno8.Size = New System.Drawing.Size(100, 20)
         Me.chi_edu_kind_school_mno8.TabIndex = 8
-        Me.chi_edu_kind_school_mno8.ValueMember = "school_name"
         '
         'chi_edu_school_type_label8
         '
@@ -7504,7 +7448,6 @@ Partial Class Form1
         Me.maineme_durable_goods_chg_combo.Name = "maineme_durable_goods_chg_combo"
         Me.maineme_durable_goods_chg_combo.Size = New System.Drawing.Size(100, 20)
         Me.maineme_durable_goods_chg_combo.TabIndex = 2
-        Me.maineme_durable_goods_chg_combo.ValueMember = "change_name"
         '
         'maineme_durable_goods_datalist
         '
@@ -7680,7 +7623,6 @@ Partial Class Form1
         Me.maineme_leisure_chg_combo.Name = "maineme_leisure_chg_combo"
         Me.maineme_leisure_chg_combo.Size = New System.Drawing.Size(100, 20)
         Me.maineme_leisure_chg_combo.TabIndex = 2
-        Me.maineme_leisure_chg_combo.ValueMember = "change_name"
         '
         'maineme_leisure_datalist
         '
@@ -7856,7 +7798,6 @@ Partial Class Form1
         Me.maineme_second_life_chg_combo.Name = "maineme_second_life_chg_combo"
         Me.maineme_second_life_chg_combo.Size = New System.Drawing.Size(100, 20)
         Me.maineme_second_life_chg_combo.TabIndex = 2
-        Me.maineme_second_life_chg_combo.ValueMember = "change_name"
         '
         'maineme_second_life_datalist
         '
@@ -7985,7 +7926,6 @@ Partial Class Form1
         Me.maineme_arrd_found_combo.Name = "maineme_arrd_found_combo"
         Me.maineme_arrd_found_combo.Size = New System.Drawing.Size(100, 20)
         Me.maineme_arrd_found_combo.TabIndex = 1
-        Me.maineme_arrd_found_combo.ValueMember = "prepara_name"
         '
         'maineme_arrd_found
         '
@@ -8374,7 +8314,6 @@ Partial Class Form1
         Me.maineme_chi_edu_area_mno8.Name = "maineme_chi_edu_area_mno8"
         Me.maineme_chi_edu_area_mno8.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_area_mno8.TabIndex = 0
-        Me.maineme_chi_edu_area_mno8.ValueMember = "area_name"
         '
         'maineme_chi_edu_area_label8
         '
@@ -8395,7 +8334,6 @@ Partial Class Form1
         Me.maineme_chi_edu_study_mno8.Name = "maineme_chi_edu_study_mno8"
         Me.maineme_chi_edu_study_mno8.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_study_mno8.TabIndex = 2
-        Me.maineme_chi_edu_study_mno8.ValueMember = "study_name"
         '
         'maineme_chi_edu_colleges_label8
         '
@@ -8416,7 +8354,6 @@ Partial Class Form1
         Me.maineme_chi_edu_college_mno8.Name = "maineme_chi_edu_college_mno8"
         Me.maineme_chi_edu_college_mno8.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_college_mno8.TabIndex = 4
-        Me.maineme_chi_edu_college_mno8.ValueMember = "collenge_name"
         '
         'maineme_chi_edu_high_school_mno8
         '
@@ -8428,7 +8365,6 @@ Partial Class Form1
         Me.maineme_chi_edu_high_school_mno8.Name = "maineme_chi_edu_high_school_mno8"
         Me.maineme_chi_edu_high_school_mno8.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_high_school_mno8.TabIndex = 5
-        Me.maineme_chi_edu_high_school_mno8.ValueMember = "school_name"
         '
         'maineme_chi_edu_mid_school_mno8
         '
@@ -8440,7 +8376,6 @@ Partial Class Form1
         Me.maineme_chi_edu_mid_school_mno8.Name = "maineme_chi_edu_mid_school_mno8"
         Me.maineme_chi_edu_mid_school_mno8.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_mid_school_mno8.TabIndex = 6
-        Me.maineme_chi_edu_mid_school_mno8.ValueMember = "school_name"
         '
         'maineme_chi_edu_ele_school_mno8
         '
@@ -8452,7 +8387,6 @@ Partial Class Form1
         Me.maineme_chi_edu_ele_school_mno8.Name = "maineme_chi_edu_ele_school_mno8"
         Me.maineme_chi_edu_ele_school_mno8.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_ele_school_mno8.TabIndex = 7
-        Me.maineme_chi_edu_ele_school_mno8.ValueMember = "school_name"
         '
         'maineme_chi_edu_kind_school_mno8
         '
@@ -8464,7 +8398,6 @@ Partial Class Form1
         Me.maineme_chi_edu_kind_school_mno8.Name = "maineme_chi_edu_kind_school_mno8"
         Me.maineme_chi_edu_kind_school_mno8.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_kind_school_mno8.TabIndex = 8
-        Me.maineme_chi_edu_kind_school_mno8.ValueMember = "school_name"
         '
         'maineme_chi_edu_school_type_label8
         '
@@ -8865,7 +8798,6 @@ Partial Class Form1
         Me.maineme_chi_edu_area_mno7.Name = "maineme_chi_edu_area_mno7"
         Me.maineme_chi_edu_area_mno7.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_area_mno7.TabIndex = 0
-        Me.maineme_chi_edu_area_mno7.ValueMember = "area_name"
         '
         'maineme_chi_edu_area_label7
         '
@@ -8886,7 +8818,6 @@ Partial Class Form1
         Me.maineme_chi_edu_study_mno7.Name = "maineme_chi_edu_study_mno7"
         Me.maineme_chi_edu_study_mno7.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_study_mno7.TabIndex = 2
-        Me.maineme_chi_edu_study_mno7.ValueMember = "study_name"
         '
         'maineme_chi_edu_colleges_label7
         '
@@ -8907,7 +8838,6 @@ Partial Class Form1
         Me.maineme_chi_edu_college_mno7.Name = "maineme_chi_edu_college_mno7"
         Me.maineme_chi_edu_college_mno7.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_college_mno7.TabIndex = 4
-        Me.maineme_chi_edu_college_mno7.ValueMember = "collenge_name"
         '
         'maineme_chi_edu_high_school_mno7
         '
@@ -8919,7 +8849,6 @@ Partial Class Form1
         Me.maineme_chi_edu_high_school_mno7.Name = "maineme_chi_edu_high_school_mno7"
         Me.maineme_chi_edu_high_school_mno7.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_high_school_mno7.TabIndex = 5
-        Me.maineme_chi_edu_high_school_mno7.ValueMember = "school_name"
         '
         'maineme_chi_edu_mid_school_mno7
         '
@@ -8931,7 +8860,6 @@ Partial Class Form1
         Me.maineme_chi_edu_mid_school_mno7.Name = "maineme_chi_edu_mid_school_mno7"
         Me.maineme_chi_edu_mid_school_mno7.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_mid_school_mno7.TabIndex = 6
-        Me.maineme_chi_edu_mid_school_mno7.ValueMember = "school_name"
         '
         'maineme_chi_edu_ele_school_mno7
         '
@@ -8943,7 +8871,6 @@ Partial Class Form1
         Me.maineme_chi_edu_ele_school_mno7.Name = "maineme_chi_edu_ele_school_mno7"
         Me.maineme_chi_edu_ele_school_mno7.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_ele_school_mno7.TabIndex = 7
-        Me.maineme_chi_edu_ele_school_mno7.ValueMember = "school_name"
         '
         'maineme_chi_edu_kind_school_mno7
         '
@@ -8955,7 +8882,6 @@ Partial Class Form1
         Me.maineme_chi_edu_kind_school_mno7.Name = "maineme_chi_edu_kind_school_mno7"
         Me.maineme_chi_edu_kind_school_mno7.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_kind_school_mno7.TabIndex = 8
-        Me.maineme_chi_edu_kind_school_mno7.ValueMember = "school_name"
         '
         'maineme_chi_edu_school_type_label7
         '
@@ -9356,7 +9282,6 @@ Partial Class Form1
         Me.maineme_chi_edu_area_mno6.Name = "maineme_chi_edu_area_mno6"
         Me.maineme_chi_edu_area_mno6.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_area_mno6.TabIndex = 0
-        Me.maineme_chi_edu_area_mno6.ValueMember = "area_name"
         '
         'maineme_chi_edu_area_label6
         '
@@ -9377,7 +9302,6 @@ Partial Class Form1
         Me.maineme_chi_edu_study_mno6.Name = "maineme_chi_edu_study_mno6"
         Me.maineme_chi_edu_study_mno6.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_study_mno6.TabIndex = 2
-        Me.maineme_chi_edu_study_mno6.ValueMember = "study_name"
     End Sub
 
 End Class

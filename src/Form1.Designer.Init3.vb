@@ -26,7 +26,6 @@ Partial Class Form1
         Me.maineme_chi_edu_college_mno6.Name = "maineme_chi_edu_college_mno6"
         Me.maineme_chi_edu_college_mno6.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_college_mno6.TabIndex = 4
-        Me.maineme_chi_edu_college_mno6.ValueMember = "collenge_name"
         '
         'maineme_chi_edu_high_school_mno6
         '
@@ -38,7 +37,6 @@ Partial Class Form1
         Me.maineme_chi_edu_high_school_mno6.Name = "maineme_chi_edu_high_school_mno6"
         Me.maineme_chi_edu_high_school_mno6.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_high_school_mno6.TabIndex = 5
-        Me.maineme_chi_edu_high_school_mno6.ValueMember = "school_name"
         '
         'maineme_chi_edu_mid_school_mno6
         '
@@ -50,7 +48,6 @@ Partial Class Form1
         Me.maineme_chi_edu_mid_school_mno6.Name = "maineme_chi_edu_mid_school_mno6"
         Me.maineme_chi_edu_mid_school_mno6.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_mid_school_mno6.TabIndex = 6
-        Me.maineme_chi_edu_mid_school_mno6.ValueMember = "school_name"
         '
         'maineme_chi_edu_ele_school_mno6
         '
@@ -62,7 +59,6 @@ Partial Class Form1
         Me.maineme_chi_edu_ele_school_mno6.Name = "maineme_chi_edu_ele_school_mno6"
         Me.maineme_chi_edu_ele_school_mno6.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_ele_school_mno6.TabIndex = 7
-        Me.maineme_chi_edu_ele_school_mno6.ValueMember = "school_name"
         '
         'maineme_chi_edu_kind_school_mno6
         '
@@ -74,7 +70,6 @@ Partial Class Form1
         Me.maineme_chi_edu_kind_school_mno6.Name = "maineme_chi_edu_kind_school_mno6"
         Me.maineme_chi_edu_kind_school_mno6.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_kind_school_mno6.TabIndex = 8
-        Me.maineme_chi_edu_kind_school_mno6.ValueMember = "school_name"
         '
         'maineme_chi_edu_school_type_label6
         '
@@ -475,7 +470,6 @@ Partial Class Form1
         Me.maineme_chi_edu_area_mno5.Name = "maineme_chi_edu_area_mno5"
         Me.maineme_chi_edu_area_mno5.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_area_mno5.TabIndex = 0
-        Me.maineme_chi_edu_area_mno5.ValueMember = "area_name"
         '
         'maineme_chi_edu_area_label5
         '
@@ -496,7 +490,6 @@ Partial Class Form1
         Me.maineme_chi_edu_study_mno5.Name = "maineme_chi_edu_study_mno5"
         Me.maineme_chi_edu_study_mno5.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_study_mno5.TabIndex = 2
-        Me.maineme_chi_edu_study_mno5.ValueMember = "study_name"
         '
         'maineme_chi_edu_colleges_label5
         '
@@ -517,7 +510,6 @@ Partial Class Form1
         Me.maineme_chi_edu_college_mno5.Name = "maineme_chi_edu_college_mno5"
         Me.maineme_chi_edu_college_mno5.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_college_mno5.TabIndex = 4
-        Me.maineme_chi_edu_college_mno5.ValueMember = "collenge_name"
         '
         'maineme_chi_edu_high_school_mno5
         '
@@ -529,7 +521,6 @@ Partial Class Form1
         Me.maineme_chi_edu_high_school_mno5.Name = "maineme_chi_edu_high_school_mno5"
         Me.maineme_chi_edu_high_school_mno5.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_high_school_mno5.TabIndex = 5
-        Me.maineme_chi_edu_high_school_mno5.ValueMember = "school_name"
         '
         'maineme_chi_edu_mid_school_mno5
         '
@@ -541,7 +532,6 @@ Partial Class Form1
         Me.maineme_chi_edu_mid_school_mno5.Name = "maineme_chi_edu_mid_school_mno5"
         Me.maineme_chi_edu_mid_school_mno5.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_mid_school_mno5.TabIndex = 6
-        Me.maineme_chi_edu_mid_school_mno5.ValueMember = "school_name"
         '
         'maineme_chi_edu_ele_school_mno5
         '
@@ -553,7 +543,6 @@ Partial Class Form1
         Me.maineme_chi_edu_ele_school_mno5.Name = "maineme_chi_edu_ele_school_mno5"
         Me.maineme_chi_edu_ele_school_mno5.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_ele_school_mno5.TabIndex = 7
-        Me.maineme_chi_edu_ele_school_mno5.ValueMember = "school_name"
         '
         'maineme_chi_edu_kind_school_mno5
         '
@@ -565,7 +554,6 @@ Partial Class Form1
         Me.maineme_chi_edu_kind_school_mno5.Name = "maineme_chi_edu_kind_school_mno5"
         Me.maineme_chi_edu_kind_school_mno5.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_kind_school_mno5.TabIndex = 8
-        Me.maineme_chi_edu_kind_school_mno5.ValueMember = "school_name"
         '
         'maineme_chi_edu_school_type_label5
         '
@@ -966,7 +954,6 @@ Partial Class Form1
         Me.maineme_chi_edu_area_mno4.Name = "maineme_chi_edu_area_mno4"
         Me.maineme_chi_edu_area_mno4.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_area_mno4.TabIndex = 0
-        Me.maineme_chi_edu_area_mno4.ValueMember = "area_name"
         '
         'maineme_chi_edu_area_label4
         '
@@ -987,7 +974,6 @@ Partial Class Form1
         Me.maineme_chi_edu_study_mno4.Name = "maineme_chi_edu_study_mno4"
         Me.maineme_chi_edu_study_mno4.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_study_mno4.TabIndex = 2
-        Me.maineme_chi_edu_study_mno4.ValueMember = "study_name"
         '
         'maineme_chi_edu_colleges_label4
         '
@@ -1008,7 +994,6 @@ Partial Class Form1
         Me.maineme_chi_edu_college_mno4.Name = "maineme_chi_edu_college_mno4"
         Me.maineme_chi_edu_college_mno4.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_college_mno4.TabIndex = 4
-        Me.maineme_chi_edu_college_mno4.ValueMember = "collenge_name"
         '
         'maineme_chi_edu_high_school_mno4
         '
@@ -1020,7 +1005,6 @@ Partial Class Form1
         Me.maineme_chi_edu_high_school_mno4.Name = "maineme_chi_edu_high_school_mno4"
         Me.maineme_chi_edu_high_school_mno4.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_high_school_mno4.TabIndex = 5
-        Me.maineme_chi_edu_high_school_mno4.ValueMember = "school_name"
         '
         'maineme_chi_edu_mid_school_mno4
         '
@@ -1032,7 +1016,6 @@ Partial Class Form1
         Me.maineme_chi_edu_mid_school_mno4.Name = "maineme_chi_edu_mid_school_mno4"
         Me.maineme_chi_edu_mid_school_mno4.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_mid_school_mno4.TabIndex = 6
-        Me.maineme_chi_edu_mid_school_mno4.ValueMember = "school_name"
         '
         'maineme_chi_edu_ele_school_mno4
         '
@@ -1044,7 +1027,6 @@ Partial Class Form1
         Me.maineme_chi_edu_ele_school_mno4.Name = "maineme_chi_edu_ele_school_mno4"
         Me.maineme_chi_edu_ele_school_mno4.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_ele_school_mno4.TabIndex = 7
-        Me.maineme_chi_edu_ele_school_mno4.ValueMember = "school_name"
         '
         'maineme_chi_edu_kind_school_mno4
         '
@@ -1056,7 +1038,6 @@ Partial Class Form1
         Me.maineme_chi_edu_kind_school_mno4.Name = "maineme_chi_edu_kind_school_mno4"
         Me.maineme_chi_edu_kind_school_mno4.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_kind_school_mno4.TabIndex = 8
-        Me.maineme_chi_edu_kind_school_mno4.ValueMember = "school_name"
         '
         'maineme_chi_edu_school_type_label4
         '
@@ -1457,7 +1438,6 @@ Partial Class Form1
         Me.maineme_chi_edu_area_mno3.Name = "maineme_chi_edu_area_mno3"
         Me.maineme_chi_edu_area_mno3.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_area_mno3.TabIndex = 0
-        Me.maineme_chi_edu_area_mno3.ValueMember = "area_name"
         '
         'maineme_chi_edu_area_label3
         '
@@ -1478,7 +1458,6 @@ Partial Class Form1
         Me.maineme_chi_edu_study_mno3.Name = "maineme_chi_edu_study_mno3"
         Me.maineme_chi_edu_study_mno3.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_study_mno3.TabIndex = 2
-        Me.maineme_chi_edu_study_mno3.ValueMember = "study_name"
         '
         'maineme_chi_edu_colleges_label3
         '
@@ -1499,7 +1478,6 @@ Partial Class Form1
         Me.maineme_chi_edu_college_mno3.Name = "maineme_chi_edu_college_mno3"
         Me.maineme_chi_edu_college_mno3.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_college_mno3.TabIndex = 4
-        Me.maineme_chi_edu_college_mno3.ValueMember = "collenge_name"
         '
         'maineme_chi_edu_high_school_mno3
         '
@@ -1511,7 +1489,6 @@ Partial Class Form1
         Me.maineme_chi_edu_high_school_mno3.Name = "maineme_chi_edu_high_school_mno3"
         Me.maineme_chi_edu_high_school_mno3.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_high_school_mno3.TabIndex = 5
-        Me.maineme_chi_edu_high_school_mno3.ValueMember = "school_name"
         '
         'maineme_chi_edu_mid_school_mno3
         '
@@ -1523,7 +1500,6 @@ Partial Class Form1
         Me.maineme_chi_edu_mid_school_mno3.Name = "maineme_chi_edu_mid_school_mno3"
         Me.maineme_chi_edu_mid_school_mno3.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_mid_school_mno3.TabIndex = 6
-        Me.maineme_chi_edu_mid_school_mno3.ValueMember = "school_name"
         '
         'maineme_chi_edu_ele_school_mno3
         '
@@ -1535,7 +1511,6 @@ Partial Class Form1
         Me.maineme_chi_edu_ele_school_mno3.Name = "maineme_chi_edu_ele_school_mno3"
         Me.maineme_chi_edu_ele_school_mno3.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_ele_school_mno3.TabIndex = 7
-        Me.maineme_chi_edu_ele_school_mno3.ValueMember = "school_name"
         '
         'maineme_chi_edu_kind_school_mno3
         '
@@ -1547,7 +1522,6 @@ Partial Class Form1
         Me.maineme_chi_edu_kind_school_mno3.Name = "maineme_chi_edu_kind_school_mno3"
         Me.maineme_chi_edu_kind_school_mno3.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_kind_school_mno3.TabIndex = 8
-        Me.maineme_chi_edu_kind_school_mno3.ValueMember = "school_name"
         '
         'maineme_chi_edu_school_type_label3
         '
@@ -1948,7 +1922,6 @@ Partial Class Form1
         Me.maineme_chi_edu_area_mno2.Name = "maineme_chi_edu_area_mno2"
         Me.maineme_chi_edu_area_mno2.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_area_mno2.TabIndex = 0
-        Me.maineme_chi_edu_area_mno2.ValueMember = "area_name"
         '
         'maineme_chi_edu_area_label2
         '
@@ -1969,7 +1942,6 @@ Partial Class Form1
         Me.maineme_chi_edu_study_mno2.Name = "maineme_chi_edu_study_mno2"
         Me.maineme_chi_edu_study_mno2.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_study_mno2.TabIndex = 2
-        Me.maineme_chi_edu_study_mno2.ValueMember = "study_name"
         '
         'maineme_chi_edu_colleges_label2
         '
@@ -1990,7 +1962,6 @@ Partial Class Form1
         Me.maineme_chi_edu_college_mno2.Name = "maineme_chi_edu_college_mno2"
         Me.maineme_chi_edu_college_mno2.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_college_mno2.TabIndex = 4
-        Me.maineme_chi_edu_college_mno2.ValueMember = "collenge_name"
         '
         'maineme_chi_edu_high_school_mno2
         '
@@ -2002,7 +1973,6 @@ Partial Class Form1
         Me.maineme_chi_edu_high_school_mno2.Name = "maineme_chi_edu_high_school_mno2"
         Me.maineme_chi_edu_high_school_mno2.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_high_school_mno2.TabIndex = 5
-        Me.maineme_chi_edu_high_school_mno2.ValueMember = "school_name"
         '
         'maineme_chi_edu_mid_school_mno2
         '
@@ -2014,7 +1984,6 @@ Partial Class Form1
         Me.maineme_chi_edu_mid_school_mno2.Name = "maineme_chi_edu_mid_school_mno2"
         Me.maineme_chi_edu_mid_school_mno2.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_mid_school_mno2.TabIndex = 6
-        Me.maineme_chi_edu_mid_school_mno2.ValueMember = "school_name"
         '
         'maineme_chi_edu_ele_school_mno2
         '
@@ -2026,7 +1995,6 @@ Partial Class Form1
         Me.maineme_chi_edu_ele_school_mno2.Name = "maineme_chi_edu_ele_school_mno2"
         Me.maineme_chi_edu_ele_school_mno2.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_ele_school_mno2.TabIndex = 7
-        Me.maineme_chi_edu_ele_school_mno2.ValueMember = "school_name"
         '
         'maineme_chi_edu_kind_school_mno2
         '
@@ -2038,7 +2006,6 @@ Partial Class Form1
         Me.maineme_chi_edu_kind_school_mno2.Name = "maineme_chi_edu_kind_school_mno2"
         Me.maineme_chi_edu_kind_school_mno2.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_kind_school_mno2.TabIndex = 8
-        Me.maineme_chi_edu_kind_school_mno2.ValueMember = "school_name"
         '
         'maineme_chi_edu_school_type_label2
         '
@@ -2439,7 +2406,6 @@ Partial Class Form1
         Me.maineme_chi_edu_area_mno1.Name = "maineme_chi_edu_area_mno1"
         Me.maineme_chi_edu_area_mno1.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_area_mno1.TabIndex = 0
-        Me.maineme_chi_edu_area_mno1.ValueMember = "area_name"
         '
         'maineme_chi_edu_area_label1
         '
@@ -2460,7 +2426,6 @@ Partial Class Form1
         Me.maineme_chi_edu_study_mno1.Name = "maineme_chi_edu_study_mno1"
         Me.maineme_chi_edu_study_mno1.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_study_mno1.TabIndex = 2
-        Me.maineme_chi_edu_study_mno1.ValueMember = "study_name"
         '
         'maineme_chi_edu_colleges_label1
         '
@@ -2481,7 +2446,6 @@ Partial Class Form1
         Me.maineme_chi_edu_college_mno1.Name = "maineme_chi_edu_college_mno1"
         Me.maineme_chi_edu_college_mno1.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_college_mno1.TabIndex = 4
-        Me.maineme_chi_edu_college_mno1.ValueMember = "collenge_name"
         '
         'maineme_chi_edu_high_school_mno1
         '
@@ -2493,7 +2457,6 @@ Partial Class Form1
         Me.maineme_chi_edu_high_school_mno1.Name = "maineme_chi_edu_high_school_mno1"
         Me.maineme_chi_edu_high_school_mno1.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_high_school_mno1.TabIndex = 5
-        Me.maineme_chi_edu_high_school_mno1.ValueMember = "school_name"
         '
         'maineme_chi_edu_mid_school_mno1
         '
@@ -2505,7 +2468,6 @@ Partial Class Form1
         Me.maineme_chi_edu_mid_school_mno1.Name = "maineme_chi_edu_mid_school_mno1"
         Me.maineme_chi_edu_mid_school_mno1.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_mid_school_mno1.TabIndex = 6
-        Me.maineme_chi_edu_mid_school_mno1.ValueMember = "school_name"
         '
         'maineme_chi_edu_ele_school_mno1
         '
@@ -2517,7 +2479,6 @@ Partial Class Form1
         Me.maineme_chi_edu_ele_school_mno1.Name = "maineme_chi_edu_ele_school_mno1"
         Me.maineme_chi_edu_ele_school_mno1.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_ele_school_mno1.TabIndex = 7
-        Me.maineme_chi_edu_ele_school_mno1.ValueMember = "school_name"
         '
         'maineme_chi_edu_kind_school_mno1
         '
@@ -2529,7 +2490,6 @@ Partial Class Form1
         Me.maineme_chi_edu_kind_school_mno1.Name = "maineme_chi_edu_kind_school_mno1"
         Me.maineme_chi_edu_kind_school_mno1.Size = New System.Drawing.Size(100, 20)
         Me.maineme_chi_edu_kind_school_mno1.TabIndex = 8
-        Me.maineme_chi_edu_kind_school_mno1.ValueMember = "school_name"
         '
         'maineme_chi_edu_school_type_label1
         '
@@ -3164,7 +3124,6 @@ Partial Class Form1
         Me.subeme_durable_goods_chg_combo.Name = "subeme_durable_goods_chg_combo"
         Me.subeme_durable_goods_chg_combo.Size = New System.Drawing.Size(100, 20)
         Me.subeme_durable_goods_chg_combo.TabIndex = 2
-        Me.subeme_durable_goods_chg_combo.ValueMember = "change_name"
         '
         'subeme_durable_goods_datalist
         '
@@ -3340,7 +3299,6 @@ Partial Class Form1
         Me.subeme_leisure_chg_combo.Name = "subeme_leisure_chg_combo"
         Me.subeme_leisure_chg_combo.Size = New System.Drawing.Size(100, 20)
         Me.subeme_leisure_chg_combo.TabIndex = 2
-        Me.subeme_leisure_chg_combo.ValueMember = "change_name"
         '
         'subeme_leisure_datalist
         '
@@ -3516,7 +3474,6 @@ Partial Class Form1
         Me.subeme_second_life_chg_combo.Name = "subeme_second_life_chg_combo"
         Me.subeme_second_life_chg_combo.Size = New System.Drawing.Size(100, 20)
         Me.subeme_second_life_chg_combo.TabIndex = 2
-        Me.subeme_second_life_chg_combo.ValueMember = "change_name"
         '
         'subeme_second_life_datalist
         '
@@ -3653,7 +3610,6 @@ Partial Class Form1
         Me.subeme_arrd_found_combo.Name = "subeme_arrd_found_combo"
         Me.subeme_arrd_found_combo.Size = New System.Drawing.Size(100, 20)
         Me.subeme_arrd_found_combo.TabIndex = 1
-        Me.subeme_arrd_found_combo.ValueMember = "prepara_name"
         '
         'subeme_arrd_found
         '
@@ -4049,7 +4005,6 @@ Partial Class Form1
         Me.subeme_chi_edu_area_mno8.Name = "subeme_chi_edu_area_mno8"
         Me.subeme_chi_edu_area_mno8.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_area_mno8.TabIndex = 0
-        Me.subeme_chi_edu_area_mno8.ValueMember = "area_name"
         '
         'subeme_chi_edu_area_label8
         '
@@ -4070,7 +4025,6 @@ Partial Class Form1
         Me.subeme_chi_edu_study_mno8.Name = "subeme_chi_edu_study_mno8"
         Me.subeme_chi_edu_study_mno8.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_study_mno8.TabIndex = 2
-        Me.subeme_chi_edu_study_mno8.ValueMember = "study_name"
         '
         'subeme_chi_edu_colleges_label8
         '
@@ -4091,7 +4045,6 @@ Partial Class Form1
         Me.subeme_chi_edu_college_mno8.Name = "subeme_chi_edu_college_mno8"
         Me.subeme_chi_edu_college_mno8.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_college_mno8.TabIndex = 4
-        Me.subeme_chi_edu_college_mno8.ValueMember = "collenge_name"
         '
         'subeme_chi_edu_high_school_mno8
         '
@@ -4103,7 +4056,6 @@ Partial Class Form1
         Me.subeme_chi_edu_high_school_mno8.Name = "subeme_chi_edu_high_school_mno8"
         Me.subeme_chi_edu_high_school_mno8.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_high_school_mno8.TabIndex = 5
-        Me.subeme_chi_edu_high_school_mno8.ValueMember = "school_name"
         '
         'subeme_chi_edu_mid_school_mno8
         '
@@ -4115,7 +4067,6 @@ Partial Class Form1
         Me.subeme_chi_edu_mid_school_mno8.Name = "subeme_chi_edu_mid_school_mno8"
         Me.subeme_chi_edu_mid_school_mno8.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_mid_school_mno8.TabIndex = 6
-        Me.subeme_chi_edu_mid_school_mno8.ValueMember = "school_name"
         '
         'subeme_chi_edu_ele_school_mno8
         '
@@ -4127,7 +4078,6 @@ Partial Class Form1
         Me.subeme_chi_edu_ele_school_mno8.Name = "subeme_chi_edu_ele_school_mno8"
         Me.subeme_chi_edu_ele_school_mno8.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_ele_school_mno8.TabIndex = 7
-        Me.subeme_chi_edu_ele_school_mno8.ValueMember = "school_name"
         '
         'subeme_chi_edu_kind_school_mno8
         '
@@ -4139,7 +4089,6 @@ Partial Class Form1
         Me.subeme_chi_edu_kind_school_mno8.Name = "subeme_chi_edu_kind_school_mno8"
         Me.subeme_chi_edu_kind_school_mno8.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_kind_school_mno8.TabIndex = 8
-        Me.subeme_chi_edu_kind_school_mno8.ValueMember = "school_name"
         '
         'subeme_chi_edu_school_type_label8
         '
@@ -4540,7 +4489,6 @@ Partial Class Form1
         Me.subeme_chi_edu_area_mno7.Name = "subeme_chi_edu_area_mno7"
         Me.subeme_chi_edu_area_mno7.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_area_mno7.TabIndex = 0
-        Me.subeme_chi_edu_area_mno7.ValueMember = "area_name"
         '
         'subeme_chi_edu_area_label7
         '
@@ -4561,7 +4509,6 @@ Partial Class Form1
         Me.subeme_chi_edu_study_mno7.Name = "subeme_chi_edu_study_mno7"
         Me.subeme_chi_edu_study_mno7.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_study_mno7.TabIndex = 2
-        Me.subeme_chi_edu_study_mno7.ValueMember = "study_name"
         '
         'subeme_chi_edu_colleges_label7
         '
@@ -4582,7 +4529,6 @@ Partial Class Form1
         Me.subeme_chi_edu_college_mno7.Name = "subeme_chi_edu_college_mno7"
         Me.subeme_chi_edu_college_mno7.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_college_mno7.TabIndex = 4
-        Me.subeme_chi_edu_college_mno7.ValueMember = "collenge_name"
         '
         'subeme_chi_edu_high_school_mno7
         '
@@ -4594,7 +4540,6 @@ Partial Class Form1
         Me.subeme_chi_edu_high_school_mno7.Name = "subeme_chi_edu_high_school_mno7"
         Me.subeme_chi_edu_high_school_mno7.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_high_school_mno7.TabIndex = 5
-        Me.subeme_chi_edu_high_school_mno7.ValueMember = "school_name"
         '
         'subeme_chi_edu_mid_school_mno7
         '
@@ -4606,7 +4551,6 @@ Partial Class Form1
         Me.subeme_chi_edu_mid_school_mno7.Name = "subeme_chi_edu_mid_school_mno7"
         Me.subeme_chi_edu_mid_school_mno7.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_mid_school_mno7.TabIndex = 6
-        Me.subeme_chi_edu_mid_school_mno7.ValueMember = "school_name"
         '
         'subeme_chi_edu_ele_school_mno7
         '
@@ -4618,7 +4562,6 @@ Partial Class Form1
         Me.subeme_chi_edu_ele_school_mno7.Name = "subeme_chi_edu_ele_school_mno7"
         Me.subeme_chi_edu_ele_school_mno7.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_ele_school_mno7.TabIndex = 7
-        Me.subeme_chi_edu_ele_school_mno7.ValueMember = "school_name"
         '
         'subeme_chi_edu_kind_school_mno7
         '
@@ -4630,7 +4573,6 @@ Partial Class Form1
         Me.subeme_chi_edu_kind_school_mno7.Name = "subeme_chi_edu_kind_school_mno7"
         Me.subeme_chi_edu_kind_school_mno7.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_kind_school_mno7.TabIndex = 8
-        Me.subeme_chi_edu_kind_school_mno7.ValueMember = "school_name"
         '
         'subeme_chi_edu_school_type_label7
         '
@@ -5031,7 +4973,6 @@ Partial Class Form1
         Me.subeme_chi_edu_area_mno6.Name = "subeme_chi_edu_area_mno6"
         Me.subeme_chi_edu_area_mno6.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_area_mno6.TabIndex = 0
-        Me.subeme_chi_edu_area_mno6.ValueMember = "area_name"
         '
         'subeme_chi_edu_area_label6
         '
@@ -5052,7 +4993,6 @@ Partial Class Form1
         Me.subeme_chi_edu_study_mno6.Name = "subeme_chi_edu_study_mno6"
         Me.subeme_chi_edu_study_mno6.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_study_mno6.TabIndex = 2
-        Me.subeme_chi_edu_study_mno6.ValueMember = "study_name"
         '
         'subeme_chi_edu_colleges_label6
         '
@@ -5073,7 +5013,6 @@ Partial Class Form1
         Me.subeme_chi_edu_college_mno6.Name = "subeme_chi_edu_college_mno6"
         Me.subeme_chi_edu_college_mno6.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_college_mno6.TabIndex = 4
-        Me.subeme_chi_edu_college_mno6.ValueMember = "collenge_name"
         '
         'subeme_chi_edu_high_school_mno6
         '
@@ -5085,7 +5024,6 @@ Partial Class Form1
         Me.subeme_chi_edu_high_school_mno6.Name = "subeme_chi_edu_high_school_mno6"
         Me.subeme_chi_edu_high_school_mno6.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_high_school_mno6.TabIndex = 5
-        Me.subeme_chi_edu_high_school_mno6.ValueMember = "school_name"
         '
         'subeme_chi_edu_mid_school_mno6
         '
@@ -5097,7 +5035,6 @@ Partial Class Form1
         Me.subeme_chi_edu_mid_school_mno6.Name = "subeme_chi_edu_mid_school_mno6"
         Me.subeme_chi_edu_mid_school_mno6.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_mid_school_mno6.TabIndex = 6
-        Me.subeme_chi_edu_mid_school_mno6.ValueMember = "school_name"
         '
         'subeme_chi_edu_ele_school_mno6
         '
@@ -5109,7 +5046,6 @@ Partial Class Form1
         Me.subeme_chi_edu_ele_school_mno6.Name = "subeme_chi_edu_ele_school_mno6"
         Me.subeme_chi_edu_ele_school_mno6.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_ele_school_mno6.TabIndex = 7
-        Me.subeme_chi_edu_ele_school_mno6.ValueMember = "school_name"
         '
         'subeme_chi_edu_kind_school_mno6
         '
@@ -5121,7 +5057,6 @@ Partial Class Form1
         Me.subeme_chi_edu_kind_school_mno6.Name = "subeme_chi_edu_kind_school_mno6"
         Me.subeme_chi_edu_kind_school_mno6.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_kind_school_mno6.TabIndex = 8
-        Me.subeme_chi_edu_kind_school_mno6.ValueMember = "school_name"
         '
         'subeme_chi_edu_school_type_label6
         '
@@ -5522,7 +5457,6 @@ Partial Class Form1
         Me.subeme_chi_edu_area_mno5.Name = "subeme_chi_edu_area_mno5"
         Me.subeme_chi_edu_area_mno5.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_area_mno5.TabIndex = 0
-        Me.subeme_chi_edu_area_mno5.ValueMember = "area_name"
         '
         'subeme_chi_edu_area_label5
         '
@@ -5543,7 +5477,6 @@ Partial Class Form1
         Me.subeme_chi_edu_study_mno5.Name = "subeme_chi_edu_study_mno5"
         Me.subeme_chi_edu_study_mno5.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_study_mno5.TabIndex = 2
-        Me.subeme_chi_edu_study_mno5.ValueMember = "study_name"
         '
         'subeme_chi_edu_colleges_label5
         '
@@ -5564,7 +5497,6 @@ Partial Class Form1
         Me.subeme_chi_edu_college_mno5.Name = "subeme_chi_edu_college_mno5"
         Me.subeme_chi_edu_college_mno5.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_college_mno5.TabIndex = 4
-        Me.subeme_chi_edu_college_mno5.ValueMember = "collenge_name"
         '
         'subeme_chi_edu_high_school_mno5
         '
@@ -5576,7 +5508,6 @@ Partial Class Form1
         Me.subeme_chi_edu_high_school_mno5.Name = "subeme_chi_edu_high_school_mno5"
         Me.subeme_chi_edu_high_school_mno5.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_high_school_mno5.TabIndex = 5
-        Me.subeme_chi_edu_high_school_mno5.ValueMember = "school_name"
         '
         'subeme_chi_edu_mid_school_mno5
         '
@@ -5588,7 +5519,6 @@ Partial Class Form1
         Me.subeme_chi_edu_mid_school_mno5.Name = "subeme_chi_edu_mid_school_mno5"
         Me.subeme_chi_edu_mid_school_mno5.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_mid_school_mno5.TabIndex = 6
-        Me.subeme_chi_edu_mid_school_mno5.ValueMember = "school_name"
         '
         'subeme_chi_edu_ele_school_mno5
         '
@@ -5600,7 +5530,6 @@ Partial Class Form1
         Me.subeme_chi_edu_ele_school_mno5.Name = "subeme_chi_edu_ele_school_mno5"
         Me.subeme_chi_edu_ele_school_mno5.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_ele_school_mno5.TabIndex = 7
-        Me.subeme_chi_edu_ele_school_mno5.ValueMember = "school_name"
         '
         'subeme_chi_edu_kind_school_mno5
         '
@@ -5612,7 +5541,6 @@ Partial Class Form1
         Me.subeme_chi_edu_kind_school_mno5.Name = "subeme_chi_edu_kind_school_mno5"
         Me.subeme_chi_edu_kind_school_mno5.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_kind_school_mno5.TabIndex = 8
-        Me.subeme_chi_edu_kind_school_mno5.ValueMember = "school_name"
         '
         'subeme_chi_edu_school_type_label5
         '
@@ -6013,7 +5941,6 @@ Partial Class Form1
         Me.subeme_chi_edu_area_mno4.Name = "subeme_chi_edu_area_mno4"
         Me.subeme_chi_edu_area_mno4.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_area_mno4.TabIndex = 0
-        Me.subeme_chi_edu_area_mno4.ValueMember = "area_name"
         '
         'subeme_chi_edu_area_label4
         '
@@ -6034,7 +5961,6 @@ Partial Class Form1
         Me.subeme_chi_edu_study_mno4.Name = "subeme_chi_edu_study_mno4"
         Me.subeme_chi_edu_study_mno4.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_study_mno4.TabIndex = 2
-        Me.subeme_chi_edu_study_mno4.ValueMember = "study_name"
         '
         'subeme_chi_edu_colleges_label4
         '
@@ -6055,7 +5981,6 @@ Partial Class Form1
         Me.subeme_chi_edu_college_mno4.Name = "subeme_chi_edu_college_mno4"
         Me.subeme_chi_edu_college_mno4.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_college_mno4.TabIndex = 4
-        Me.subeme_chi_edu_college_mno4.ValueMember = "collenge_name"
         '
         'subeme_chi_edu_high_school_mno4
         '
@@ -6067,7 +5992,6 @@ Partial Class Form1
         Me.subeme_chi_edu_high_school_mno4.Name = "subeme_chi_edu_high_school_mno4"
         Me.subeme_chi_edu_high_school_mno4.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_high_school_mno4.TabIndex = 5
-        Me.subeme_chi_edu_high_school_mno4.ValueMember = "school_name"
         '
         'subeme_chi_edu_mid_school_mno4
         '
@@ -6079,7 +6003,6 @@ Partial Class Form1
         Me.subeme_chi_edu_mid_school_mno4.Name = "subeme_chi_edu_mid_school_mno4"
         Me.subeme_chi_edu_mid_school_mno4.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_mid_school_mno4.TabIndex = 6
-        Me.subeme_chi_edu_mid_school_mno4.ValueMember = "school_name"
         '
         'subeme_chi_edu_ele_school_mno4
         '
@@ -6091,7 +6014,6 @@ Partial Class Form1
         Me.subeme_chi_edu_ele_school_mno4.Name = "subeme_chi_edu_ele_school_mno4"
         Me.subeme_chi_edu_ele_school_mno4.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_ele_school_mno4.TabIndex = 7
-        Me.subeme_chi_edu_ele_school_mno4.ValueMember = "school_name"
         '
         'subeme_chi_edu_kind_school_mno4
         '
@@ -6103,7 +6025,6 @@ Partial Class Form1
         Me.subeme_chi_edu_kind_school_mno4.Name = "subeme_chi_edu_kind_school_mno4"
         Me.subeme_chi_edu_kind_school_mno4.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_kind_school_mno4.TabIndex = 8
-        Me.subeme_chi_edu_kind_school_mno4.ValueMember = "school_name"
         '
         'subeme_chi_edu_school_type_label4
         '
@@ -6504,7 +6425,6 @@ Partial Class Form1
         Me.subeme_chi_edu_area_mno3.Name = "subeme_chi_edu_area_mno3"
         Me.subeme_chi_edu_area_mno3.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_area_mno3.TabIndex = 0
-        Me.subeme_chi_edu_area_mno3.ValueMember = "area_name"
         '
         'subeme_chi_edu_area_label3
         '
@@ -6525,7 +6445,6 @@ Partial Class Form1
         Me.subeme_chi_edu_study_mno3.Name = "subeme_chi_edu_study_mno3"
         Me.subeme_chi_edu_study_mno3.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_study_mno3.TabIndex = 2
-        Me.subeme_chi_edu_study_mno3.ValueMember = "study_name"
         '
         'subeme_chi_edu_colleges_label3
         '
@@ -6546,7 +6465,6 @@ Partial Class Form1
         Me.subeme_chi_edu_college_mno3.Name = "subeme_chi_edu_college_mno3"
         Me.subeme_chi_edu_college_mno3.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_college_mno3.TabIndex = 4
-        Me.subeme_chi_edu_college_mno3.ValueMember = "collenge_name"
         '
         'subeme_chi_edu_high_school_mno3
         '
@@ -6558,7 +6476,6 @@ Partial Class Form1
         Me.subeme_chi_edu_high_school_mno3.Name = "subeme_chi_edu_high_school_mno3"
         Me.subeme_chi_edu_high_school_mno3.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_high_school_mno3.TabIndex = 5
-        Me.subeme_chi_edu_high_school_mno3.ValueMember = "school_name"
         '
         'subeme_chi_edu_mid_school_mno3
         '
@@ -6570,7 +6487,6 @@ Partial Class Form1
         Me.subeme_chi_edu_mid_school_mno3.Name = "subeme_chi_edu_mid_school_mno3"
         Me.subeme_chi_edu_mid_school_mno3.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_mid_school_mno3.TabIndex = 6
-        Me.subeme_chi_edu_mid_school_mno3.ValueMember = "school_name"
         '
         'subeme_chi_edu_ele_school_mno3
         '
@@ -6582,7 +6498,6 @@ Partial Class Form1
         Me.subeme_chi_edu_ele_school_mno3.Name = "subeme_chi_edu_ele_school_mno3"
         Me.subeme_chi_edu_ele_school_mno3.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_ele_school_mno3.TabIndex = 7
-        Me.subeme_chi_edu_ele_school_mno3.ValueMember = "school_name"
         '
         'subeme_chi_edu_kind_school_mno3
         '
@@ -6594,7 +6509,6 @@ Partial Class Form1
         Me.subeme_chi_edu_kind_school_mno3.Name = "subeme_chi_edu_kind_school_mno3"
         Me.subeme_chi_edu_kind_school_mno3.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_kind_school_mno3.TabIndex = 8
-        Me.subeme_chi_edu_kind_school_mno3.ValueMember = "school_name"
         '
         'subeme_chi_edu_school_type_label3
         '
@@ -6995,7 +6909,6 @@ Partial Class Form1
         Me.subeme_chi_edu_area_mno2.Name = "subeme_chi_edu_area_mno2"
         Me.subeme_chi_edu_area_mno2.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_area_mno2.TabIndex = 0
-        Me.subeme_chi_edu_area_mno2.ValueMember = "area_name"
         '
         'subeme_chi_edu_area_label2
         '
@@ -7016,7 +6929,6 @@ Partial Class Form1
         Me.subeme_chi_edu_study_mno2.Name = "subeme_chi_edu_study_mno2"
         Me.subeme_chi_edu_study_mno2.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_study_mno2.TabIndex = 2
-        Me.subeme_chi_edu_study_mno2.ValueMember = "study_name"
         '
         'subeme_chi_edu_colleges_label2
         '
@@ -7037,7 +6949,6 @@ Partial Class Form1
         Me.subeme_chi_edu_college_mno2.Name = "subeme_chi_edu_college_mno2"
         Me.subeme_chi_edu_college_mno2.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_college_mno2.TabIndex = 4
-        Me.subeme_chi_edu_college_mno2.ValueMember = "collenge_name"
         '
         'subeme_chi_edu_high_school_mno2
         '
@@ -7049,7 +6960,6 @@ Partial Class Form1
         Me.subeme_chi_edu_high_school_mno2.Name = "subeme_chi_edu_high_school_mno2"
         Me.subeme_chi_edu_high_school_mno2.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_high_school_mno2.TabIndex = 5
-        Me.subeme_chi_edu_high_school_mno2.ValueMember = "school_name"
         '
         'subeme_chi_edu_mid_school_mno2
         '
@@ -7061,7 +6971,6 @@ Partial Class Form1
         Me.subeme_chi_edu_mid_school_mno2.Name = "subeme_chi_edu_mid_school_mno2"
         Me.subeme_chi_edu_mid_school_mno2.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_mid_school_mno2.TabIndex = 6
-        Me.subeme_chi_edu_mid_school_mno2.ValueMember = "school_name"
         '
         'subeme_chi_edu_ele_school_mno2
         '
@@ -7073,7 +6982,6 @@ Partial Class Form1
         Me.subeme_chi_edu_ele_school_mno2.Name = "subeme_chi_edu_ele_school_mno2"
         Me.subeme_chi_edu_ele_school_mno2.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_ele_school_mno2.TabIndex = 7
-        Me.subeme_chi_edu_ele_school_mno2.ValueMember = "school_name"
         '
         'subeme_chi_edu_kind_school_mno2
         '
@@ -7085,7 +6993,6 @@ Partial Class Form1
         Me.subeme_chi_edu_kind_school_mno2.Name = "subeme_chi_edu_kind_school_mno2"
         Me.subeme_chi_edu_kind_school_mno2.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_kind_school_mno2.TabIndex = 8
-        Me.subeme_chi_edu_kind_school_mno2.ValueMember = "school_name"
         '
         'subeme_chi_edu_school_type_label2
         '
@@ -7476,7 +7383,6 @@ Partial Class Form1
         Me.subeme_chi_edu_area_mno1.Name = "subeme_chi_edu_area_mno1"
         Me.subeme_chi_edu_area_mno1.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_area_mno1.TabIndex = 0
-        Me.subeme_chi_edu_area_mno1.ValueMember = "area_name"
         '
         'subeme_chi_edu_area_label1
         '
@@ -7497,7 +7403,6 @@ Partial Class Form1
         Me.subeme_chi_edu_study_mno1.Name = "subeme_chi_edu_study_mno1"
         Me.subeme_chi_edu_study_mno1.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_study_mno1.TabIndex = 2
-        Me.subeme_chi_edu_study_mno1.ValueMember = "study_name"
         '
         'subeme_chi_edu_colleges_label1
         '
@@ -7518,7 +7423,6 @@ Partial Class Form1
         Me.subeme_chi_edu_college_mno1.Name = "subeme_chi_edu_college_mno1"
         Me.subeme_chi_edu_college_mno1.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_college_mno1.TabIndex = 4
-        Me.subeme_chi_edu_college_mno1.ValueMember = "collenge_name"
         '
         'subeme_chi_edu_high_school_mno1
         '
@@ -7530,7 +7434,6 @@ Partial Class Form1
         Me.subeme_chi_edu_high_school_mno1.Name = "subeme_chi_edu_high_school_mno1"
         Me.subeme_chi_edu_high_school_mno1.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_high_school_mno1.TabIndex = 5
-        Me.subeme_chi_edu_high_school_mno1.ValueMember = "school_name"
         '
         'subeme_chi_edu_mid_school_mno1
         '
@@ -7542,7 +7445,6 @@ Partial Class Form1
         Me.subeme_chi_edu_mid_school_mno1.Name = "subeme_chi_edu_mid_school_mno1"
         Me.subeme_chi_edu_mid_school_mno1.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_mid_school_mno1.TabIndex = 6
-        Me.subeme_chi_edu_mid_school_mno1.ValueMember = "school_name"
         '
         'subeme_chi_edu_ele_school_mno1
         '
@@ -7554,7 +7456,6 @@ Partial Class Form1
         Me.subeme_chi_edu_ele_school_mno1.Name = "subeme_chi_edu_ele_school_mno1"
         Me.subeme_chi_edu_ele_school_mno1.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_ele_school_mno1.TabIndex = 7
-        Me.subeme_chi_edu_ele_school_mno1.ValueMember = "school_name"
         '
         'subeme_chi_edu_kind_school_mno1
         '
@@ -7566,7 +7467,6 @@ Partial Class Form1
         Me.subeme_chi_edu_kind_school_mno1.Name = "subeme_chi_edu_kind_school_mno1"
         Me.subeme_chi_edu_kind_school_mno1.Size = New System.Drawing.Size(100, 20)
         Me.subeme_chi_edu_kind_school_mno1.TabIndex = 8
-        Me.subeme_chi_edu_kind_school_mno1.ValueMember = "school_name"
         '
         'subeme_chi_edu_school_type_label1
         '
@@ -8204,7 +8104,6 @@ Partial Class Form1
         Me.maininc_durable_goods_chg_combo.Name = "maininc_durable_goods_chg_combo"
         Me.maininc_durable_goods_chg_combo.Size = New System.Drawing.Size(100, 20)
         Me.maininc_durable_goods_chg_combo.TabIndex = 2
-        Me.maininc_durable_goods_chg_combo.ValueMember = "change_name"
         '
         'maininc_durable_goods_datalist
         '
@@ -8380,7 +8279,6 @@ Partial Class Form1
         Me.maininc_leisure_chg_combo.Name = "maininc_leisure_chg_combo"
         Me.maininc_leisure_chg_combo.Size = New System.Drawing.Size(100, 20)
         Me.maininc_leisure_chg_combo.TabIndex = 2
-        Me.maininc_leisure_chg_combo.ValueMember = "change_name"
         '
         'maininc_leisure_datalist
         '
@@ -8556,7 +8454,6 @@ Partial Class Form1
         Me.maininc_second_life_chg_combo.Name = "maininc_second_life_chg_combo"
         Me.maininc_second_life_chg_combo.Size = New System.Drawing.Size(100, 20)
         Me.maininc_second_life_chg_combo.TabIndex = 2
-        Me.maininc_second_life_chg_combo.ValueMember = "change_name"
         '
         'maininc_second_life_datalist
         '
@@ -8693,7 +8590,6 @@ Partial Class Form1
         Me.maininc_arrd_found_combo.Name = "maininc_arrd_found_combo"
         Me.maininc_arrd_found_combo.Size = New System.Drawing.Size(100, 20)
         Me.maininc_arrd_found_combo.TabIndex = 1
-        Me.maininc_arrd_found_combo.ValueMember = "prepara_name"
         '
         'maininc_arrd_found
         '
@@ -8755,7 +8651,6 @@ Partial Class Form1
         Me.maininc_arrd_found_c1_combo.Name = "maininc_arrd_found_c1_combo"
         Me.maininc_arrd_found_c1_combo.Size = New System.Drawing.Size(100, 20)
         Me.maininc_arrd_found_c1_combo.TabIndex = 1
-        Me.maininc_arrd_found_c1_combo.ValueMember = "prepara_name"
         '
         'maininc_arrd_found_c1_bef_label
         '
@@ -8859,7 +8754,6 @@ Partial Class Form1
         Me.maininc_arrd_found_c2_combo.Name = "maininc_arrd_found_c2_combo"
         Me.maininc_arrd_found_c2_combo.Size = New System.Drawing.Size(100, 20)
         Me.maininc_arrd_found_c2_combo.TabIndex = 1
-        Me.maininc_arrd_found_c2_combo.ValueMember = "prepara_name"
         '
         'maininc_arrd_found_c2
         '
@@ -9255,7 +9149,6 @@ Partial Class Form1
         Me.maininc_chi_edu_area_mno7.Name = "maininc_chi_edu_area_mno7"
         Me.maininc_chi_edu_area_mno7.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_area_mno7.TabIndex = 0
-        Me.maininc_chi_edu_area_mno7.ValueMember = "area_name"
         '
         'maininc_chi_edu_area_label7
         '
@@ -9276,7 +9169,6 @@ Partial Class Form1
         Me.maininc_chi_edu_study_mno7.Name = "maininc_chi_edu_study_mno7"
         Me.maininc_chi_edu_study_mno7.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_study_mno7.TabIndex = 2
-        Me.maininc_chi_edu_study_mno7.ValueMember = "study_name"
         '
         'maininc_chi_edu_colleges_label7
         '
@@ -9297,7 +9189,6 @@ Partial Class Form1
         Me.maininc_chi_edu_college_mno7.Name = "maininc_chi_edu_college_mno7"
         Me.maininc_chi_edu_college_mno7.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_college_mno7.TabIndex = 4
-        Me.maininc_chi_edu_college_mno7.ValueMember = "collenge_name"
         '
         'maininc_chi_edu_high_school_mno7
         '
@@ -9309,7 +9200,6 @@ Partial Class Form1
         Me.maininc_chi_edu_high_school_mno7.Name = "maininc_chi_edu_high_school_mno7"
         Me.maininc_chi_edu_high_school_mno7.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_high_school_mno7.TabIndex = 5
-        Me.maininc_chi_edu_high_school_mno7.ValueMember = "school_name"
         '
         'maininc_chi_edu_mid_school_mno7
         '
@@ -9321,7 +9211,6 @@ Partial Class Form1
         Me.maininc_chi_edu_mid_school_mno7.Name = "maininc_chi_edu_mid_school_mno7"
         Me.maininc_chi_edu_mid_school_mno7.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_mid_school_mno7.TabIndex = 6
-        Me.maininc_chi_edu_mid_school_mno7.ValueMember = "school_name"
         '
         'maininc_chi_edu_ele_school_mno7
         '
@@ -9333,7 +9222,6 @@ Partial Class Form1
         Me.maininc_chi_edu_ele_school_mno7.Name = "maininc_chi_edu_ele_school_mno7"
         Me.maininc_chi_edu_ele_school_mno7.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_ele_school_mno7.TabIndex = 7
-        Me.maininc_chi_edu_ele_school_mno7.ValueMember = "school_name"
         '
         'maininc_chi_edu_kind_school_mno7
         '
@@ -9345,7 +9233,6 @@ Partial Class Form1
         Me.maininc_chi_edu_kind_school_mno7.Name = "maininc_chi_edu_kind_school_mno7"
         Me.maininc_chi_edu_kind_school_mno7.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_kind_school_mno7.TabIndex = 8
-        Me.maininc_chi_edu_kind_school_mno7.ValueMember = "school_name"
         '
         'maininc_chi_edu_school_type_label7
         '

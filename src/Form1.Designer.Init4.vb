@@ -143,7 +143,6 @@ Partial Class Form1
         Me.maininc_chi_edu_area_mno8.Name = "maininc_chi_edu_area_mno8"
         Me.maininc_chi_edu_area_mno8.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_area_mno8.TabIndex = 0
-        Me.maininc_chi_edu_area_mno8.ValueMember = "area_name"
         '
         'maininc_chi_edu_area_label8
         '
@@ -164,7 +163,6 @@ Partial Class Form1
         Me.maininc_chi_edu_study_mno8.Name = "maininc_chi_edu_study_mno8"
         Me.maininc_chi_edu_study_mno8.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_study_mno8.TabIndex = 2
-        Me.maininc_chi_edu_study_mno8.ValueMember = "study_name"
         '
         'maininc_chi_edu_colleges_label8
         '
@@ -185,7 +183,6 @@ Partial Class Form1
         Me.maininc_chi_edu_college_mno8.Name = "maininc_chi_edu_college_mno8"
         Me.maininc_chi_edu_college_mno8.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_college_mno8.TabIndex = 4
-        Me.maininc_chi_edu_college_mno8.ValueMember = "collenge_name"
         '
         'maininc_chi_edu_high_school_mno8
         '
@@ -197,7 +194,6 @@ Partial Class Form1
         Me.maininc_chi_edu_high_school_mno8.Name = "maininc_chi_edu_high_school_mno8"
         Me.maininc_chi_edu_high_school_mno8.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_high_school_mno8.TabIndex = 5
-        Me.maininc_chi_edu_high_school_mno8.ValueMember = "school_name"
         '
         'maininc_chi_edu_mid_school_mno8
         '
@@ -209,7 +205,6 @@ Partial Class Form1
         Me.maininc_chi_edu_mid_school_mno8.Name = "maininc_chi_edu_mid_school_mno8"
         Me.maininc_chi_edu_mid_school_mno8.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_mid_school_mno8.TabIndex = 6
-        Me.maininc_chi_edu_mid_school_mno8.ValueMember = "school_name"
         '
         'maininc_chi_edu_ele_school_mno8
         '
@@ -221,7 +216,6 @@ Partial Class Form1
         Me.maininc_chi_edu_ele_school_mno8.Name = "maininc_chi_edu_ele_school_mno8"
         Me.maininc_chi_edu_ele_school_mno8.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_ele_school_mno8.TabIndex = 7
-        Me.maininc_chi_edu_ele_school_mno8.ValueMember = "school_name"
         '
         'maininc_chi_edu_kind_school_mno8
         '
@@ -233,7 +227,6 @@ Partial Class Form1
         Me.maininc_chi_edu_kind_school_mno8.Name = "maininc_chi_edu_kind_school_mno8"
         Me.maininc_chi_edu_kind_school_mno8.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_kind_school_mno8.TabIndex = 8
-        Me.maininc_chi_edu_kind_school_mno8.ValueMember = "school_name"
         '
         'maininc_chi_edu_school_type_label8
         '
@@ -825,7 +818,6 @@ Partial Class Form1
         Me.maininc_chi_edu_area_mno6.Name = "maininc_chi_edu_area_mno6"
         Me.maininc_chi_edu_area_mno6.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_area_mno6.TabIndex = 0
-        Me.maininc_chi_edu_area_mno6.ValueMember = "area_name"
         '
         'maininc_chi_edu_area_label6
         '
@@ -846,7 +838,6 @@ Partial Class Form1
         Me.maininc_chi_edu_study_mno6.Name = "maininc_chi_edu_study_mno6"
         Me.maininc_chi_edu_study_mno6.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_study_mno6.TabIndex = 2
-        Me.maininc_chi_edu_study_mno6.ValueMember = "study_name"
         '
         'maininc_chi_edu_colleges_label6
         '
@@ -867,7 +858,6 @@ Partial Class Form1
         Me.maininc_chi_edu_college_mno6.Name = "maininc_chi_edu_college_mno6"
         Me.maininc_chi_edu_college_mno6.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_college_mno6.TabIndex = 4
-        Me.maininc_chi_edu_college_mno6.ValueMember = "collenge_name"
         '
         'maininc_chi_edu_high_school_mno6
         '
@@ -879,7 +869,6 @@ Partial Class Form1
         Me.maininc_chi_edu_high_school_mno6.Name = "maininc_chi_edu_high_school_mno6"
         Me.maininc_chi_edu_high_school_mno6.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_high_school_mno6.TabIndex = 5
-        Me.maininc_chi_edu_high_school_mno6.ValueMember = "school_name"
         '
         'maininc_chi_edu_mid_school_mno6
         '
@@ -891,7 +880,6 @@ Partial Class Form1
         Me.maininc_chi_edu_mid_school_mno6.Name = "maininc_chi_edu_mid_school_mno6"
         Me.maininc_chi_edu_mid_school_mno6.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_mid_school_mno6.TabIndex = 6
-        Me.maininc_chi_edu_mid_school_mno6.ValueMember = "school_name"
         '
         'maininc_chi_edu_ele_school_mno6
         '
@@ -903,7 +891,6 @@ Partial Class Form1
         Me.maininc_chi_edu_ele_school_mno6.Name = "maininc_chi_edu_ele_school_mno6"
         Me.maininc_chi_edu_ele_school_mno6.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_ele_school_mno6.TabIndex = 7
-        Me.maininc_chi_edu_ele_school_mno6.ValueMember = "school_name"
         '
         'maininc_chi_edu_kind_school_mno6
         '
@@ -915,7 +902,6 @@ Partial Class Form1
         Me.maininc_chi_edu_kind_school_mno6.Name = "maininc_chi_edu_kind_school_mno6"
         Me.maininc_chi_edu_kind_school_mno6.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_kind_school_mno6.TabIndex = 8
-        Me.maininc_chi_edu_kind_school_mno6.ValueMember = "school_name"
         '
         'maininc_chi_edu_school_type_label6
         '
@@ -1316,7 +1302,6 @@ Partial Class Form1
         Me.maininc_chi_edu_area_mno5.Name = "maininc_chi_edu_area_mno5"
         Me.maininc_chi_edu_area_mno5.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_area_mno5.TabIndex = 0
-        Me.maininc_chi_edu_area_mno5.ValueMember = "area_name"
         '
         'maininc_chi_edu_area_label5
         '
@@ -1337,7 +1322,6 @@ Partial Class Form1
         Me.maininc_chi_edu_study_mno5.Name = "maininc_chi_edu_study_mno5"
         Me.maininc_chi_edu_study_mno5.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_study_mno5.TabIndex = 2
-        Me.maininc_chi_edu_study_mno5.ValueMember = "study_name"
         '
         'maininc_chi_edu_colleges_label5
         '
@@ -1358,7 +1342,6 @@ Partial Class Form1
         Me.maininc_chi_edu_college_mno5.Name = "maininc_chi_edu_college_mno5"
         Me.maininc_chi_edu_college_mno5.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_college_mno5.TabIndex = 4
-        Me.maininc_chi_edu_college_mno5.ValueMember = "collenge_name"
         '
         'maininc_chi_edu_high_school_mno5
         '
@@ -1370,7 +1353,6 @@ Partial Class Form1
         Me.maininc_chi_edu_high_school_mno5.Name = "maininc_chi_edu_high_school_mno5"
         Me.maininc_chi_edu_high_school_mno5.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_high_school_mno5.TabIndex = 5
-        Me.maininc_chi_edu_high_school_mno5.ValueMember = "school_name"
         '
         'maininc_chi_edu_mid_school_mno5
         '
@@ -1382,7 +1364,6 @@ Partial Class Form1
         Me.maininc_chi_edu_mid_school_mno5.Name = "maininc_chi_edu_mid_school_mno5"
         Me.maininc_chi_edu_mid_school_mno5.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_mid_school_mno5.TabIndex = 6
-        Me.maininc_chi_edu_mid_school_mno5.ValueMember = "school_name"
         '
         'maininc_chi_edu_ele_school_mno5
         '
@@ -1394,7 +1375,6 @@ Partial Class Form1
         Me.maininc_chi_edu_ele_school_mno5.Name = "maininc_chi_edu_ele_school_mno5"
         Me.maininc_chi_edu_ele_school_mno5.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_ele_school_mno5.TabIndex = 7
-        Me.maininc_chi_edu_ele_school_mno5.ValueMember = "school_name"
         '
         'maininc_chi_edu_kind_school_mno5
         '
@@ -1406,7 +1386,6 @@ Partial Class Form1
         Me.maininc_chi_edu_kind_school_mno5.Name = "maininc_chi_edu_kind_school_mno5"
         Me.maininc_chi_edu_kind_school_mno5.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_kind_school_mno5.TabIndex = 8
-        Me.maininc_chi_edu_kind_school_mno5.ValueMember = "school_name"
         '
         'maininc_chi_edu_school_type_label5
         '
@@ -1807,7 +1786,6 @@ Partial Class Form1
         Me.maininc_chi_edu_area_mno4.Name = "maininc_chi_edu_area_mno4"
         Me.maininc_chi_edu_area_mno4.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_area_mno4.TabIndex = 0
-        Me.maininc_chi_edu_area_mno4.ValueMember = "area_name"
         '
         'maininc_chi_edu_area_label4
         '
@@ -1828,7 +1806,6 @@ Partial Class Form1
         Me.maininc_chi_edu_study_mno4.Name = "maininc_chi_edu_study_mno4"
         Me.maininc_chi_edu_study_mno4.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_study_mno4.TabIndex = 2
-        Me.maininc_chi_edu_study_mno4.ValueMember = "study_name"
         '
         'maininc_chi_edu_colleges_label4
         '
@@ -1849,7 +1826,6 @@ Partial Class Form1
         Me.maininc_chi_edu_college_mno4.Name = "maininc_chi_edu_college_mno4"
         Me.maininc_chi_edu_college_mno4.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_college_mno4.TabIndex = 4
-        Me.maininc_chi_edu_college_mno4.ValueMember = "collenge_name"
         '
         'maininc_chi_edu_high_school_mno4
         '
@@ -1861,7 +1837,6 @@ Partial Class Form1
         Me.maininc_chi_edu_high_school_mno4.Name = "maininc_chi_edu_high_school_mno4"
         Me.maininc_chi_edu_high_school_mno4.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_high_school_mno4.TabIndex = 5
-        Me.maininc_chi_edu_high_school_mno4.ValueMember = "school_name"
         '
         'maininc_chi_edu_mid_school_mno4
         '
@@ -1873,7 +1848,6 @@ Partial Class Form1
         Me.maininc_chi_edu_mid_school_mno4.Name = "maininc_chi_edu_mid_school_mno4"
         Me.maininc_chi_edu_mid_school_mno4.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_mid_school_mno4.TabIndex = 6
-        Me.maininc_chi_edu_mid_school_mno4.ValueMember = "school_name"
         '
         'maininc_chi_edu_ele_school_mno4
         '
@@ -1885,7 +1859,6 @@ Partial Class Form1
         Me.maininc_chi_edu_ele_school_mno4.Name = "maininc_chi_edu_ele_school_mno4"
         Me.maininc_chi_edu_ele_school_mno4.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_ele_school_mno4.TabIndex = 7
-        Me.maininc_chi_edu_ele_school_mno4.ValueMember = "school_name"
         '
         'maininc_chi_edu_kind_school_mno4
         '
@@ -1897,7 +1870,6 @@ Partial Class Form1
         Me.maininc_chi_edu_kind_school_mno4.Name = "maininc_chi_edu_kind_school_mno4"
         Me.maininc_chi_edu_kind_school_mno4.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_kind_school_mno4.TabIndex = 8
-        Me.maininc_chi_edu_kind_school_mno4.ValueMember = "school_name"
         '
         'maininc_chi_edu_school_type_label4
         '
@@ -2298,7 +2270,6 @@ Partial Class Form1
         Me.maininc_chi_edu_area_mno3.Name = "maininc_chi_edu_area_mno3"
         Me.maininc_chi_edu_area_mno3.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_area_mno3.TabIndex = 0
-        Me.maininc_chi_edu_area_mno3.ValueMember = "area_name"
         '
         'maininc_chi_edu_area_label3
         '
@@ -2319,7 +2290,6 @@ Partial Class Form1
         Me.maininc_chi_edu_study_mno3.Name = "maininc_chi_edu_study_mno3"
         Me.maininc_chi_edu_study_mno3.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_study_mno3.TabIndex = 2
-        Me.maininc_chi_edu_study_mno3.ValueMember = "study_name"
         '
         'maininc_chi_edu_colleges_label3
         '
@@ -2340,7 +2310,6 @@ Partial Class Form1
         Me.maininc_chi_edu_college_mno3.Name = "maininc_chi_edu_college_mno3"
         Me.maininc_chi_edu_college_mno3.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_college_mno3.TabIndex = 4
-        Me.maininc_chi_edu_college_mno3.ValueMember = "collenge_name"
         '
         'maininc_chi_edu_high_school_mno3
         '
@@ -2352,7 +2321,6 @@ Partial Class Form1
         Me.maininc_chi_edu_high_school_mno3.Name = "maininc_chi_edu_high_school_mno3"
         Me.maininc_chi_edu_high_school_mno3.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_high_school_mno3.TabIndex = 5
-        Me.maininc_chi_edu_high_school_mno3.ValueMember = "school_name"
         '
         'maininc_chi_edu_mid_school_mno3
         '
@@ -2364,7 +2332,6 @@ Partial Class Form1
         Me.maininc_chi_edu_mid_school_mno3.Name = "maininc_chi_edu_mid_school_mno3"
         Me.maininc_chi_edu_mid_school_mno3.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_mid_school_mno3.TabIndex = 6
-        Me.maininc_chi_edu_mid_school_mno3.ValueMember = "school_name"
         '
         'maininc_chi_edu_ele_school_mno3
         '
@@ -2376,7 +2343,6 @@ Partial Class Form1
         Me.maininc_chi_edu_ele_school_mno3.Name = "maininc_chi_edu_ele_school_mno3"
         Me.maininc_chi_edu_ele_school_mno3.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_ele_school_mno3.TabIndex = 7
-        Me.maininc_chi_edu_ele_school_mno3.ValueMember = "school_name"
         '
         'maininc_chi_edu_kind_school_mno3
         '
@@ -2388,7 +2354,6 @@ Partial Class Form1
         Me.maininc_chi_edu_kind_school_mno3.Name = "maininc_chi_edu_kind_school_mno3"
         Me.maininc_chi_edu_kind_school_mno3.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_kind_school_mno3.TabIndex = 8
-        Me.maininc_chi_edu_kind_school_mno3.ValueMember = "school_name"
         '
         'maininc_chi_edu_school_type_label3
         '
@@ -2789,7 +2754,6 @@ Partial Class Form1
         Me.maininc_chi_edu_area_mno2.Name = "maininc_chi_edu_area_mno2"
         Me.maininc_chi_edu_area_mno2.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_area_mno2.TabIndex = 0
-        Me.maininc_chi_edu_area_mno2.ValueMember = "area_name"
         '
         'maininc_chi_edu_area_label2
         '
@@ -2810,7 +2774,6 @@ Partial Class Form1
         Me.maininc_chi_edu_study_mno2.Name = "maininc_chi_edu_study_mno2"
         Me.maininc_chi_edu_study_mno2.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_study_mno2.TabIndex = 2
-        Me.maininc_chi_edu_study_mno2.ValueMember = "study_name"
         '
         'maininc_chi_edu_colleges_label2
         '
@@ -2831,7 +2794,6 @@ Partial Class Form1
         Me.maininc_chi_edu_college_mno2.Name = "maininc_chi_edu_college_mno2"
         Me.maininc_chi_edu_college_mno2.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_college_mno2.TabIndex = 4
-        Me.maininc_chi_edu_college_mno2.ValueMember = "collenge_name"
         '
         'maininc_chi_edu_high_school_mno2
         '
@@ -2843,7 +2805,6 @@ Partial Class Form1
         Me.maininc_chi_edu_high_school_mno2.Name = "maininc_chi_edu_high_school_mno2"
         Me.maininc_chi_edu_high_school_mno2.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_high_school_mno2.TabIndex = 5
-        Me.maininc_chi_edu_high_school_mno2.ValueMember = "school_name"
         '
         'maininc_chi_edu_mid_school_mno2
         '
@@ -2855,7 +2816,6 @@ Partial Class Form1
         Me.maininc_chi_edu_mid_school_mno2.Name = "maininc_chi_edu_mid_school_mno2"
         Me.maininc_chi_edu_mid_school_mno2.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_mid_school_mno2.TabIndex = 6
-        Me.maininc_chi_edu_mid_school_mno2.ValueMember = "school_name"
         '
         'maininc_chi_edu_ele_school_mno2
         '
@@ -2867,7 +2827,6 @@ Partial Class Form1
         Me.maininc_chi_edu_ele_school_mno2.Name = "maininc_chi_edu_ele_school_mno2"
         Me.maininc_chi_edu_ele_school_mno2.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_ele_school_mno2.TabIndex = 7
-        Me.maininc_chi_edu_ele_school_mno2.ValueMember = "school_name"
         '
         'maininc_chi_edu_kind_school_mno2
         '
@@ -2879,7 +2838,6 @@ Partial Class Form1
         Me.maininc_chi_edu_kind_school_mno2.Name = "maininc_chi_edu_kind_school_mno2"
         Me.maininc_chi_edu_kind_school_mno2.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_kind_school_mno2.TabIndex = 8
-        Me.maininc_chi_edu_kind_school_mno2.ValueMember = "school_name"
         '
         'maininc_chi_edu_school_type_label2
         '
@@ -3089,7 +3047,6 @@ Partial Class Form1
         Me.maininc_chi_edu_area_mno1.Name = "maininc_chi_edu_area_mno1"
         Me.maininc_chi_edu_area_mno1.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_area_mno1.TabIndex = 0
-        Me.maininc_chi_edu_area_mno1.ValueMember = "area_name"
         '
         'maininc_chi_edu_area_label1
         '
@@ -3110,7 +3067,6 @@ Partial Class Form1
         Me.maininc_chi_edu_study_mno1.Name = "maininc_chi_edu_study_mno1"
         Me.maininc_chi_edu_study_mno1.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_study_mno1.TabIndex = 2
-        Me.maininc_chi_edu_study_mno1.ValueMember = "study_name"
         '
         'maininc_chi_edu_colleges_label1
         '
@@ -3131,7 +3087,6 @@ Partial Class Form1
         Me.maininc_chi_edu_college_mno1.Name = "maininc_chi_edu_college_mno1"
         Me.maininc_chi_edu_college_mno1.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_college_mno1.TabIndex = 4
-        Me.maininc_chi_edu_college_mno1.ValueMember = "collenge_name"
         '
         'maininc_chi_edu_high_school_mno1
         '
@@ -3143,7 +3098,6 @@ Partial Class Form1
         Me.maininc_chi_edu_high_school_mno1.Name = "maininc_chi_edu_high_school_mno1"
         Me.maininc_chi_edu_high_school_mno1.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_high_school_mno1.TabIndex = 5
-        Me.maininc_chi_edu_high_school_mno1.ValueMember = "school_name"
         '
         'maininc_chi_edu_mid_school_mno1
         '
@@ -3155,7 +3109,6 @@ Partial Class Form1
         Me.maininc_chi_edu_mid_school_mno1.Name = "maininc_chi_edu_mid_school_mno1"
         Me.maininc_chi_edu_mid_school_mno1.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_mid_school_mno1.TabIndex = 6
-        Me.maininc_chi_edu_mid_school_mno1.ValueMember = "school_name"
         '
         'maininc_chi_edu_ele_school_mno1
         '
@@ -3167,7 +3120,6 @@ Partial Class Form1
         Me.maininc_chi_edu_ele_school_mno1.Name = "maininc_chi_edu_ele_school_mno1"
         Me.maininc_chi_edu_ele_school_mno1.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_ele_school_mno1.TabIndex = 7
-        Me.maininc_chi_edu_ele_school_mno1.ValueMember = "school_name"
         '
         'maininc_chi_edu_kind_school_mno1
         '
@@ -3179,7 +3131,6 @@ Partial Class Form1
         Me.maininc_chi_edu_kind_school_mno1.Name = "maininc_chi_edu_kind_school_mno1"
         Me.maininc_chi_edu_kind_school_mno1.Size = New System.Drawing.Size(100, 20)
         Me.maininc_chi_edu_kind_school_mno1.TabIndex = 8
-        Me.maininc_chi_edu_kind_school_mno1.ValueMember = "school_name"
         '
         'maininc_chi_edu_school_type_label1
         '
@@ -4431,7 +4382,6 @@ Partial Class Form1
         Me.subinc_arrd_found_combo.Name = "subinc_arrd_found_combo"
         Me.subinc_arrd_found_combo.Size = New System.Drawing.Size(100, 20)
         Me.subinc_arrd_found_combo.TabIndex = 1
-        Me.subinc_arrd_found_combo.ValueMember = "prepara_name"
         '
         'subinc_arrd_found
         '
@@ -4503,7 +4453,6 @@ Partial Class Form1
         Me.subinc_arrd_found_c1_combo.Name = "subinc_arrd_found_c1_combo"
         Me.subinc_arrd_found_c1_combo.Size = New System.Drawing.Size(100, 20)
         Me.subinc_arrd_found_c1_combo.TabIndex = 2
-        Me.subinc_arrd_found_c1_combo.ValueMember = "prepara_name"
         '
         'subinc_arrd_found_c1_aft_label
         '
@@ -4597,7 +4546,6 @@ Partial Class Form1
         Me.subinc_arrd_found_c2_combo.Name = "subinc_arrd_found_c2_combo"
         Me.subinc_arrd_found_c2_combo.Size = New System.Drawing.Size(100, 20)
         Me.subinc_arrd_found_c2_combo.TabIndex = 1
-        Me.subinc_arrd_found_c2_combo.ValueMember = "prepara_name"
         '
         'subinc_arrd_found_c2
         '
@@ -4993,7 +4941,6 @@ Partial Class Form1
         Me.subinc_chi_edu_area_mno5.Name = "subinc_chi_edu_area_mno5"
         Me.subinc_chi_edu_area_mno5.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_area_mno5.TabIndex = 0
-        Me.subinc_chi_edu_area_mno5.ValueMember = "area_name"
         '
         'subinc_chi_edu_area_label5
         '
@@ -5014,7 +4961,6 @@ Partial Class Form1
         Me.subinc_chi_edu_study_mno5.Name = "subinc_chi_edu_study_mno5"
         Me.subinc_chi_edu_study_mno5.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_study_mno5.TabIndex = 2
-        Me.subinc_chi_edu_study_mno5.ValueMember = "study_name"
         '
         'subinc_chi_edu_colleges_label5
         '
@@ -5035,7 +4981,6 @@ Partial Class Form1
         Me.subinc_chi_edu_college_mno5.Name = "subinc_chi_edu_college_mno5"
         Me.subinc_chi_edu_college_mno5.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_college_mno5.TabIndex = 4
-        Me.subinc_chi_edu_college_mno5.ValueMember = "collenge_name"
         '
         'subinc_chi_edu_high_school_mno5
         '
@@ -5047,7 +4992,6 @@ Partial Class Form1
         Me.subinc_chi_edu_high_school_mno5.Name = "subinc_chi_edu_high_school_mno5"
         Me.subinc_chi_edu_high_school_mno5.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_high_school_mno5.TabIndex = 5
-        Me.subinc_chi_edu_high_school_mno5.ValueMember = "school_name"
         '
         'subinc_chi_edu_mid_school_mno5
         '
@@ -5059,7 +5003,6 @@ Partial Class Form1
         Me.subinc_chi_edu_mid_school_mno5.Name = "subinc_chi_edu_mid_school_mno5"
         Me.subinc_chi_edu_mid_school_mno5.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_mid_school_mno5.TabIndex = 6
-        Me.subinc_chi_edu_mid_school_mno5.ValueMember = "school_name"
         '
         'subinc_chi_edu_ele_school_mno5
         '
@@ -5071,7 +5014,6 @@ Partial Class Form1
         Me.subinc_chi_edu_ele_school_mno5.Name = "subinc_chi_edu_ele_school_mno5"
         Me.subinc_chi_edu_ele_school_mno5.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_ele_school_mno5.TabIndex = 7
-        Me.subinc_chi_edu_ele_school_mno5.ValueMember = "school_name"
         '
         'subinc_chi_edu_kind_school_mno5
         '
@@ -5083,7 +5025,6 @@ Partial Class Form1
         Me.subinc_chi_edu_kind_school_mno5.Name = "subinc_chi_edu_kind_school_mno5"
         Me.subinc_chi_edu_kind_school_mno5.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_kind_school_mno5.TabIndex = 8
-        Me.subinc_chi_edu_kind_school_mno5.ValueMember = "school_name"
         '
         'subinc_chi_edu_school_type_label5
         '
@@ -5484,7 +5425,6 @@ Partial Class Form1
         Me.subinc_chi_edu_area_mno8.Name = "subinc_chi_edu_area_mno8"
         Me.subinc_chi_edu_area_mno8.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_area_mno8.TabIndex = 0
-        Me.subinc_chi_edu_area_mno8.ValueMember = "area_name"
         '
         'subinc_chi_edu_area_label8
         '
@@ -5505,7 +5445,6 @@ Partial Class Form1
         Me.subinc_chi_edu_study_mno8.Name = "subinc_chi_edu_study_mno8"
         Me.subinc_chi_edu_study_mno8.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_study_mno8.TabIndex = 2
-        Me.subinc_chi_edu_study_mno8.ValueMember = "study_name"
         '
         'subinc_chi_edu_colleges_label8
         '
@@ -5526,7 +5465,6 @@ Partial Class Form1
         Me.subinc_chi_edu_college_mno8.Name = "subinc_chi_edu_college_mno8"
         Me.subinc_chi_edu_college_mno8.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_college_mno8.TabIndex = 4
-        Me.subinc_chi_edu_college_mno8.ValueMember = "collenge_name"
         '
         'subinc_chi_edu_high_school_mno8
         '
@@ -5538,7 +5476,6 @@ Partial Class Form1
         Me.subinc_chi_edu_high_school_mno8.Name = "subinc_chi_edu_high_school_mno8"
         Me.subinc_chi_edu_high_school_mno8.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_high_school_mno8.TabIndex = 5
-        Me.subinc_chi_edu_high_school_mno8.ValueMember = "school_name"
         '
         'subinc_chi_edu_mid_school_mno8
         '
@@ -5550,7 +5487,6 @@ Partial Class Form1
         Me.subinc_chi_edu_mid_school_mno8.Name = "subinc_chi_edu_mid_school_mno8"
         Me.subinc_chi_edu_mid_school_mno8.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_mid_school_mno8.TabIndex = 6
-        Me.subinc_chi_edu_mid_school_mno8.ValueMember = "school_name"
         '
         'subinc_chi_edu_ele_school_mno8
         '
@@ -5562,7 +5498,6 @@ Partial Class Form1
         Me.subinc_chi_edu_ele_school_mno8.Name = "subinc_chi_edu_ele_school_mno8"
         Me.subinc_chi_edu_ele_school_mno8.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_ele_school_mno8.TabIndex = 7
-        Me.subinc_chi_edu_ele_school_mno8.ValueMember = "school_name"
         '
         'subinc_chi_edu_kind_school_mno8
         '
@@ -5574,7 +5509,6 @@ Partial Class Form1
         Me.subinc_chi_edu_kind_school_mno8.Name = "subinc_chi_edu_kind_school_mno8"
         Me.subinc_chi_edu_kind_school_mno8.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_kind_school_mno8.TabIndex = 8
-        Me.subinc_chi_edu_kind_school_mno8.ValueMember = "school_name"
         '
         'subinc_chi_edu_school_type_label8
         '
@@ -5975,7 +5909,6 @@ Partial Class Form1
         Me.subinc_chi_edu_area_mno7.Name = "subinc_chi_edu_area_mno7"
         Me.subinc_chi_edu_area_mno7.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_area_mno7.TabIndex = 0
-        Me.subinc_chi_edu_area_mno7.ValueMember = "area_name"
         '
         'subinc_chi_edu_area_label7
         '
@@ -5996,7 +5929,6 @@ Partial Class Form1
         Me.subinc_chi_edu_study_mno7.Name = "subinc_chi_edu_study_mno7"
         Me.subinc_chi_edu_study_mno7.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_study_mno7.TabIndex = 2
-        Me.subinc_chi_edu_study_mno7.ValueMember = "study_name"
         '
         'subinc_chi_edu_colleges_label7
         '
@@ -6017,7 +5949,6 @@ Partial Class Form1
         Me.subinc_chi_edu_college_mno7.Name = "subinc_chi_edu_college_mno7"
         Me.subinc_chi_edu_college_mno7.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_college_mno7.TabIndex = 4
-        Me.subinc_chi_edu_college_mno7.ValueMember = "collenge_name"
         '
         'subinc_chi_edu_high_school_mno7
         '
@@ -6029,7 +5960,6 @@ Partial Class Form1
         Me.subinc_chi_edu_high_school_mno7.Name = "subinc_chi_edu_high_school_mno7"
         Me.subinc_chi_edu_high_school_mno7.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_high_school_mno7.TabIndex = 5
-        Me.subinc_chi_edu_high_school_mno7.ValueMember = "school_name"
         '
         'subinc_chi_edu_mid_school_mno7
         '
@@ -6041,7 +5971,6 @@ Partial Class Form1
         Me.subinc_chi_edu_mid_school_mno7.Name = "subinc_chi_edu_mid_school_mno7"
         Me.subinc_chi_edu_mid_school_mno7.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_mid_school_mno7.TabIndex = 6
-        Me.subinc_chi_edu_mid_school_mno7.ValueMember = "school_name"
         '
         'subinc_chi_edu_ele_school_mno7
         '
@@ -6053,7 +5982,6 @@ Partial Class Form1
         Me.subinc_chi_edu_ele_school_mno7.Name = "subinc_chi_edu_ele_school_mno7"
         Me.subinc_chi_edu_ele_school_mno7.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_ele_school_mno7.TabIndex = 7
-        Me.subinc_chi_edu_ele_school_mno7.ValueMember = "school_name"
         '
         'subinc_chi_edu_kind_school_mno7
         '
@@ -6065,7 +5993,6 @@ Partial Class Form1
         Me.subinc_chi_edu_kind_school_mno7.Name = "subinc_chi_edu_kind_school_mno7"
         Me.subinc_chi_edu_kind_school_mno7.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_kind_school_mno7.TabIndex = 8
-        Me.subinc_chi_edu_kind_school_mno7.ValueMember = "school_name"
         '
         'subinc_chi_edu_school_type_label7
         '
@@ -6466,7 +6393,6 @@ Partial Class Form1
         Me.subinc_chi_edu_ele_school_mno6.Name = "subinc_chi_edu_ele_school_mno6"
         Me.subinc_chi_edu_ele_school_mno6.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_ele_school_mno6.TabIndex = 0
-        Me.subinc_chi_edu_ele_school_mno6.ValueMember = "school_name"
         '
         'subinc_chi_edu_kind_school_mno6
         '
@@ -6478,7 +6404,6 @@ Partial Class Form1
         Me.subinc_chi_edu_kind_school_mno6.Name = "subinc_chi_edu_kind_school_mno6"
         Me.subinc_chi_edu_kind_school_mno6.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_kind_school_mno6.TabIndex = 1
-        Me.subinc_chi_edu_kind_school_mno6.ValueMember = "school_name"
         '
         'subinc_chi_edu_school_type_label6
         '
@@ -6544,7 +6469,6 @@ Partial Class Form1
         Me.subinc_chi_edu_area_mno6.Name = "subinc_chi_edu_area_mno6"
         Me.subinc_chi_edu_area_mno6.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_area_mno6.TabIndex = 8
-        Me.subinc_chi_edu_area_mno6.ValueMember = "area_name"
         '
         'subinc_chi_edu_area_label6
         '
@@ -6565,7 +6489,6 @@ Partial Class Form1
         Me.subinc_chi_edu_study_mno6.Name = "subinc_chi_edu_study_mno6"
         Me.subinc_chi_edu_study_mno6.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_study_mno6.TabIndex = 10
-        Me.subinc_chi_edu_study_mno6.ValueMember = "study_name"
         '
         'subinc_chi_edu_colleges_label6
         '
@@ -6586,7 +6509,6 @@ Partial Class Form1
         Me.subinc_chi_edu_college_mno6.Name = "subinc_chi_edu_college_mno6"
         Me.subinc_chi_edu_college_mno6.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_college_mno6.TabIndex = 12
-        Me.subinc_chi_edu_college_mno6.ValueMember = "collenge_name"
         '
         'subinc_chi_edu_high_school_mno6
         '
@@ -6598,7 +6520,6 @@ Partial Class Form1
         Me.subinc_chi_edu_high_school_mno6.Name = "subinc_chi_edu_high_school_mno6"
         Me.subinc_chi_edu_high_school_mno6.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_high_school_mno6.TabIndex = 13
-        Me.subinc_chi_edu_high_school_mno6.ValueMember = "school_name"
         '
         'subinc_chi_edu_mid_school_mno6
         '
@@ -6610,7 +6531,6 @@ Partial Class Form1
         Me.subinc_chi_edu_mid_school_mno6.Name = "subinc_chi_edu_mid_school_mno6"
         Me.subinc_chi_edu_mid_school_mno6.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_mid_school_mno6.TabIndex = 14
-        Me.subinc_chi_edu_mid_school_mno6.ValueMember = "school_name"
         '
         'subinc_chi_edu_all_val_panel6
         '
@@ -6957,7 +6877,6 @@ Partial Class Form1
         Me.subinc_chi_edu_area_mno4.Name = "subinc_chi_edu_area_mno4"
         Me.subinc_chi_edu_area_mno4.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_area_mno4.TabIndex = 0
-        Me.subinc_chi_edu_area_mno4.ValueMember = "area_name"
         '
         'subinc_chi_edu_area_label4
         '
@@ -6978,7 +6897,6 @@ Partial Class Form1
         Me.subinc_chi_edu_study_mno4.Name = "subinc_chi_edu_study_mno4"
         Me.subinc_chi_edu_study_mno4.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_study_mno4.TabIndex = 2
-        Me.subinc_chi_edu_study_mno4.ValueMember = "study_name"
         '
         'subinc_chi_edu_colleges_label4
         '
@@ -6999,7 +6917,6 @@ Partial Class Form1
         Me.subinc_chi_edu_college_mno4.Name = "subinc_chi_edu_college_mno4"
         Me.subinc_chi_edu_college_mno4.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_college_mno4.TabIndex = 4
-        Me.subinc_chi_edu_college_mno4.ValueMember = "collenge_name"
         '
         'subinc_chi_edu_high_school_mno4
         '
@@ -7011,7 +6928,6 @@ Partial Class Form1
         Me.subinc_chi_edu_high_school_mno4.Name = "subinc_chi_edu_high_school_mno4"
         Me.subinc_chi_edu_high_school_mno4.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_high_school_mno4.TabIndex = 5
-        Me.subinc_chi_edu_high_school_mno4.ValueMember = "school_name"
         '
         'subinc_chi_edu_mid_school_mno4
         '
@@ -7023,7 +6939,6 @@ Partial Class Form1
         Me.subinc_chi_edu_mid_school_mno4.Name = "subinc_chi_edu_mid_school_mno4"
         Me.subinc_chi_edu_mid_school_mno4.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_mid_school_mno4.TabIndex = 6
-        Me.subinc_chi_edu_mid_school_mno4.ValueMember = "school_name"
         '
         'subinc_chi_edu_ele_school_mno4
         '
@@ -7035,7 +6950,6 @@ Partial Class Form1
         Me.subinc_chi_edu_ele_school_mno4.Name = "subinc_chi_edu_ele_school_mno4"
         Me.subinc_chi_edu_ele_school_mno4.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_ele_school_mno4.TabIndex = 7
-        Me.subinc_chi_edu_ele_school_mno4.ValueMember = "school_name"
         '
         'subinc_chi_edu_kind_school_mno4
         '
@@ -7047,7 +6961,6 @@ Partial Class Form1
         Me.subinc_chi_edu_kind_school_mno4.Name = "subinc_chi_edu_kind_school_mno4"
         Me.subinc_chi_edu_kind_school_mno4.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_kind_school_mno4.TabIndex = 8
-        Me.subinc_chi_edu_kind_school_mno4.ValueMember = "school_name"
         '
         'subinc_chi_edu_school_type_label4
         '
@@ -7448,7 +7361,6 @@ Partial Class Form1
         Me.subinc_chi_edu_area_mno3.Name = "subinc_chi_edu_area_mno3"
         Me.subinc_chi_edu_area_mno3.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_area_mno3.TabIndex = 0
-        Me.subinc_chi_edu_area_mno3.ValueMember = "area_name"
         '
         'subinc_chi_edu_area_label3
         '
@@ -7469,7 +7381,6 @@ Partial Class Form1
         Me.subinc_chi_edu_study_mno3.Name = "subinc_chi_edu_study_mno3"
         Me.subinc_chi_edu_study_mno3.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_study_mno3.TabIndex = 2
-        Me.subinc_chi_edu_study_mno3.ValueMember = "study_name"
         '
         'subinc_chi_edu_colleges_label3
         '
@@ -7490,7 +7401,6 @@ Partial Class Form1
         Me.subinc_chi_edu_college_mno3.Name = "subinc_chi_edu_college_mno3"
         Me.subinc_chi_edu_college_mno3.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_college_mno3.TabIndex = 4
-        Me.subinc_chi_edu_college_mno3.ValueMember = "collenge_name"
         '
         'subinc_chi_edu_high_school_mno3
         '
@@ -7502,7 +7412,6 @@ Partial Class Form1
         Me.subinc_chi_edu_high_school_mno3.Name = "subinc_chi_edu_high_school_mno3"
         Me.subinc_chi_edu_high_school_mno3.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_high_school_mno3.TabIndex = 5
-        Me.subinc_chi_edu_high_school_mno3.ValueMember = "school_name"
         '
         'subinc_chi_edu_mid_school_mno3
         '
@@ -7514,7 +7423,6 @@ Partial Class Form1
         Me.subinc_chi_edu_mid_school_mno3.Name = "subinc_chi_edu_mid_school_mno3"
         Me.subinc_chi_edu_mid_school_mno3.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_mid_school_mno3.TabIndex = 6
-        Me.subinc_chi_edu_mid_school_mno3.ValueMember = "school_name"
         '
         'subinc_chi_edu_ele_school_mno3
         '
@@ -7526,7 +7434,6 @@ Partial Class Form1
         Me.subinc_chi_edu_ele_school_mno3.Name = "subinc_chi_edu_ele_school_mno3"
         Me.subinc_chi_edu_ele_school_mno3.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_ele_school_mno3.TabIndex = 7
-        Me.subinc_chi_edu_ele_school_mno3.ValueMember = "school_name"
         '
         'subinc_chi_edu_kind_school_mno3
         '
@@ -7538,7 +7445,6 @@ Partial Class Form1
         Me.subinc_chi_edu_kind_school_mno3.Name = "subinc_chi_edu_kind_school_mno3"
         Me.subinc_chi_edu_kind_school_mno3.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_kind_school_mno3.TabIndex = 8
-        Me.subinc_chi_edu_kind_school_mno3.ValueMember = "school_name"
         '
         'subinc_chi_edu_school_type_label3
         '
@@ -7939,7 +7845,6 @@ Partial Class Form1
         Me.subinc_chi_edu_area_mno2.Name = "subinc_chi_edu_area_mno2"
         Me.subinc_chi_edu_area_mno2.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_area_mno2.TabIndex = 0
-        Me.subinc_chi_edu_area_mno2.ValueMember = "area_name"
         '
         'subinc_chi_edu_area_label2
         '
@@ -7960,7 +7865,6 @@ Partial Class Form1
         Me.subinc_chi_edu_study_mno2.Name = "subinc_chi_edu_study_mno2"
         Me.subinc_chi_edu_study_mno2.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_study_mno2.TabIndex = 2
-        Me.subinc_chi_edu_study_mno2.ValueMember = "study_name"
         '
         'subinc_chi_edu_colleges_label2
         '
@@ -7981,7 +7885,6 @@ Partial Class Form1
         Me.subinc_chi_edu_college_mno2.Name = "subinc_chi_edu_college_mno2"
         Me.subinc_chi_edu_college_mno2.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_college_mno2.TabIndex = 4
-        Me.subinc_chi_edu_college_mno2.ValueMember = "collenge_name"
         '
         'subinc_chi_edu_high_school_mno2
         '
@@ -7993,7 +7896,6 @@ Partial Class Form1
         Me.subinc_chi_edu_high_school_mno2.Name = "subinc_chi_edu_high_school_mno2"
         Me.subinc_chi_edu_high_school_mno2.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_high_school_mno2.TabIndex = 5
-        Me.subinc_chi_edu_high_school_mno2.ValueMember = "school_name"
         '
         'subinc_chi_edu_mid_school_mno2
         '
@@ -8005,7 +7907,6 @@ Partial Class Form1
         Me.subinc_chi_edu_mid_school_mno2.Name = "subinc_chi_edu_mid_school_mno2"
         Me.subinc_chi_edu_mid_school_mno2.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_mid_school_mno2.TabIndex = 6
-        Me.subinc_chi_edu_mid_school_mno2.ValueMember = "school_name"
         '
         'subinc_chi_edu_ele_school_mno2
         '
@@ -8017,7 +7918,6 @@ Partial Class Form1
         Me.subinc_chi_edu_ele_school_mno2.Name = "subinc_chi_edu_ele_school_mno2"
         Me.subinc_chi_edu_ele_school_mno2.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_ele_school_mno2.TabIndex = 7
-        Me.subinc_chi_edu_ele_school_mno2.ValueMember = "school_name"
         '
         'subinc_chi_edu_kind_school_mno2
         '
@@ -8029,7 +7929,6 @@ Partial Class Form1
         Me.subinc_chi_edu_kind_school_mno2.Name = "subinc_chi_edu_kind_school_mno2"
         Me.subinc_chi_edu_kind_school_mno2.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_kind_school_mno2.TabIndex = 8
-        Me.subinc_chi_edu_kind_school_mno2.ValueMember = "school_name"
         '
         'subinc_chi_edu_school_type_label2
         '
@@ -8430,7 +8329,6 @@ Partial Class Form1
         Me.subinc_chi_edu_area_mno1.Name = "subinc_chi_edu_area_mno1"
         Me.subinc_chi_edu_area_mno1.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_area_mno1.TabIndex = 0
-        Me.subinc_chi_edu_area_mno1.ValueMember = "area_name"
         '
         'subinc_chi_edu_area_label1
         '
@@ -8451,7 +8349,6 @@ Partial Class Form1
         Me.subinc_chi_edu_study_mno1.Name = "subinc_chi_edu_study_mno1"
         Me.subinc_chi_edu_study_mno1.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_study_mno1.TabIndex = 2
-        Me.subinc_chi_edu_study_mno1.ValueMember = "study_name"
         '
         'subinc_chi_edu_colleges_label1
         '
@@ -8472,7 +8369,6 @@ Partial Class Form1
         Me.subinc_chi_edu_college_mno1.Name = "subinc_chi_edu_college_mno1"
         Me.subinc_chi_edu_college_mno1.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_college_mno1.TabIndex = 4
-        Me.subinc_chi_edu_college_mno1.ValueMember = "collenge_name"
         '
         'subinc_chi_edu_high_school_mno1
         '
@@ -8484,7 +8380,6 @@ Partial Class Form1
         Me.subinc_chi_edu_high_school_mno1.Name = "subinc_chi_edu_high_school_mno1"
         Me.subinc_chi_edu_high_school_mno1.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_high_school_mno1.TabIndex = 5
-        Me.subinc_chi_edu_high_school_mno1.ValueMember = "school_name"
         '
         'subinc_chi_edu_mid_school_mno1
         '
@@ -8496,7 +8391,6 @@ Partial Class Form1
         Me.subinc_chi_edu_mid_school_mno1.Name = "subinc_chi_edu_mid_school_mno1"
         Me.subinc_chi_edu_mid_school_mno1.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_mid_school_mno1.TabIndex = 6
-        Me.subinc_chi_edu_mid_school_mno1.ValueMember = "school_name"
         '
         'subinc_chi_edu_ele_school_mno1
         '
@@ -8508,7 +8402,6 @@ Partial Class Form1
         Me.subinc_chi_edu_ele_school_mno1.Name = "subinc_chi_edu_ele_school_mno1"
         Me.subinc_chi_edu_ele_school_mno1.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_ele_school_mno1.TabIndex = 7
-        Me.subinc_chi_edu_ele_school_mno1.ValueMember = "school_name"
         '
         'subinc_chi_edu_kind_school_mno1
         '
@@ -8520,7 +8413,6 @@ Partial Class Form1
         Me.subinc_chi_edu_kind_school_mno1.Name = "subinc_chi_edu_kind_school_mno1"
         Me.subinc_chi_edu_kind_school_mno1.Size = New System.Drawing.Size(100, 20)
         Me.subinc_chi_edu_kind_school_mno1.TabIndex = 8
-        Me.subinc_chi_edu_kind_school_mno1.ValueMember = "school_name"
         '
         'subinc_chi_edu_school_type_label1
         '
