@@ -141,7 +141,7 @@ Partial Class Form1
         Me.profile_birthday_colum.DataPropertyName = "fam_birthday"
         Me.profile_birthday_colum.HeaderText = "生年月日"
         Me.profile_birthday_colum.Name = "profile_birthday_colum"
-        Me.profile_birthday_colum.Width = 66
+        Me.profile_birthday_colum.Width = 90
         '
         'profile_age_colum
         '
@@ -272,7 +272,7 @@ Partial Class Form1
         Me.all_in_fs_no_colum.DataPropertyName = "all_in_fs_no"
         Me.all_in_fs_no_colum.HeaderText = "対象者"
         Me.all_in_fs_no_colum.Name = "all_in_fs_no_colum"
-        Me.all_in_fs_no_colum.Width = 60
+        Me.all_in_fs_no_colum.Width = 90
         '
         'all_in_startage_colum
         '
@@ -469,7 +469,7 @@ Partial Class Form1
         Me.othincome_fsno_colum.HeaderText = "対象者"
         Me.othincome_fsno_colum.Name = "othincome_fsno_colum"
         Me.othincome_fsno_colum.ValueMember = "fam_name"
-        Me.othincome_fsno_colum.Width = 60
+        Me.othincome_fsno_colum.Width = 90
         '
         'othincome_startage_colum
         '
@@ -669,7 +669,7 @@ Partial Class Form1
         Me.reinterd_fsno_colum.HeaderText = "対象者"
         Me.reinterd_fsno_colum.Name = "reinterd_fsno_colum"
         Me.reinterd_fsno_colum.ValueMember = "fam_name"
-        Me.reinterd_fsno_colum.Width = 60
+        Me.reinterd_fsno_colum.Width = 90
         '
         'reinterd_startage_colum
         '
@@ -829,7 +829,7 @@ Partial Class Form1
         '
         Me.tmp_income_datalist.AllowUserToResizeRows = False
         Me.tmp_income_datalist.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.tmp_income_datalist.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.tmpincome_mno_colum, Me.tmpincome_fsno_colum, Me.tmpincome_startage_colum, Me.tmpincome_dispincome_colum, Me.tmpincome_memo_colum, Me.IdDataGridViewTextBoxColumn7, Me.tmpincome_family_no_colum, Me.tmpincome_fami_pat_no_colum, Me.TmpimcomenoDataGridViewTextBoxColumn})
+        Me.tmp_income_datalist.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.tmpincome_mno_colum, Me.tmpincome_fsno_colum, Me.tmpincome_startage_colum, Me.tmpincome_dispincome_colum, Me.tmpincome_memo_colum, Me.IdDataGridViewTextBoxColumn7, Me.tmpincome_family_no_colum, Me.tmpincome_fami_pat_no_colum, Me.TmpimcomenoDataGridViewTextBoxColumn, Me.EndageDataGridViewTextBoxColumn})
         Me.tmp_income_datalist.DataSource = Me.TmpimcometblBindingSource
         Me.tmp_income_datalist.Location = New System.Drawing.Point(6, 38)
         Me.tmp_income_datalist.Name = "tmp_income_datalist"
@@ -855,7 +855,7 @@ Partial Class Form1
         Me.tmpincome_fsno_colum.HeaderText = "対象者"
         Me.tmpincome_fsno_colum.Name = "tmpincome_fsno_colum"
         Me.tmpincome_fsno_colum.ValueMember = "fam_name"
-        Me.tmpincome_fsno_colum.Width = 60
+        Me.tmpincome_fsno_colum.Width = 90
         '
         'tmpincome_startage_colum
         '
@@ -905,6 +905,13 @@ Partial Class Form1
         Me.TmpimcomenoDataGridViewTextBoxColumn.HeaderText = "tmp_imcome_no"
         Me.TmpimcomenoDataGridViewTextBoxColumn.Name = "TmpimcomenoDataGridViewTextBoxColumn"
         Me.TmpimcomenoDataGridViewTextBoxColumn.Visible = False
+        '
+        'EndageDataGridViewTextBoxColumn
+        '
+        Me.EndageDataGridViewTextBoxColumn.DataPropertyName = "end_age"
+        Me.EndageDataGridViewTextBoxColumn.HeaderText = "終了年齢"
+        Me.EndageDataGridViewTextBoxColumn.Name = "EndageDataGridViewTextBoxColumn"
+        Me.EndageDataGridViewTextBoxColumn.Visible = False
         '
         'tmp_income_all_panel
         '
@@ -1015,7 +1022,7 @@ Partial Class Form1
         '
         Me.ano_income_datalist.AllowUserToResizeRows = False
         Me.ano_income_datalist.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.ano_income_datalist.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.anoincome_name_colum, Me.anoincome_fsno_colum, Me.anoincome_startage_colum, Me.anoincome_dispincome_colum, Me.anoincome_endage_colum, Me.anoincome_memo_colum, Me.anoincome_fami_pat_no_colum, Me.IdDataGridViewTextBoxColumn6, Me.anoincome_family_no_colum, Me.AnoimcomenoDataGridViewTextBoxColumn})
+        Me.ano_income_datalist.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.anoincome_name_colum, Me.anoincome_fsno_colum, Me.anoincome_startage_colum, Me.anoincome_dispincome_colum, Me.anoincome_endage_colum, Me.anoincome_memo_colum, Me.anoincome_fam_pat_no_colum, Me.IdDataGridViewTextBoxColumn6, Me.anoincome_family_no_colum, Me.AnoimcomenoDataGridViewTextBoxColumn})
         Me.ano_income_datalist.DataSource = Me.AnoimcometblBindingSource
         Me.ano_income_datalist.Location = New System.Drawing.Point(6, 38)
         Me.ano_income_datalist.Name = "ano_income_datalist"
@@ -1026,7 +1033,7 @@ Partial Class Form1
         'anoincome_name_colum
         '
         Me.anoincome_name_colum.DataPropertyName = "ano_imcome_name"
-        Me.anoincome_name_colum.HeaderText = "名称"
+        Me.anoincome_name_colum.HeaderText = "収入名"
         Me.anoincome_name_colum.Name = "anoincome_name_colum"
         Me.anoincome_name_colum.Width = 60
         '
@@ -1038,7 +1045,7 @@ Partial Class Form1
         Me.anoincome_fsno_colum.HeaderText = "対象者"
         Me.anoincome_fsno_colum.Name = "anoincome_fsno_colum"
         Me.anoincome_fsno_colum.ValueMember = "fam_name"
-        Me.anoincome_fsno_colum.Width = 60
+        Me.anoincome_fsno_colum.Width = 90
         '
         'anoincome_startage_colum
         '
@@ -1068,12 +1075,12 @@ Partial Class Form1
         Me.anoincome_memo_colum.Name = "anoincome_memo_colum"
         Me.anoincome_memo_colum.Width = 60
         '
-        'anoincome_fami_pat_no_colum
+        'anoincome_fam_pat_no_colum
         '
-        Me.anoincome_fami_pat_no_colum.DataPropertyName = "fami_pat_no"
-        Me.anoincome_fami_pat_no_colum.HeaderText = "fami_pat_no"
-        Me.anoincome_fami_pat_no_colum.Name = "anoincome_fami_pat_no_colum"
-        Me.anoincome_fami_pat_no_colum.Visible = False
+        Me.anoincome_fam_pat_no_colum.DataPropertyName = "fami_pat_no"
+        Me.anoincome_fam_pat_no_colum.HeaderText = "fami_pat_no"
+        Me.anoincome_fam_pat_no_colum.Name = "anoincome_fam_pat_no_colum"
+        Me.anoincome_fam_pat_no_colum.Visible = False
         '
         'IdDataGridViewTextBoxColumn6
         '
@@ -1205,12 +1212,79 @@ Partial Class Form1
         '
         Me.soc_ins_datalist.AllowUserToResizeRows = False
         Me.soc_ins_datalist.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.soc_ins_datalist.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.socins_fsno_colum, Me.socins_socinsval_colum, Me.socins_growthrate_colum, Me.socins_startage_colum, Me.socins_endage_colum, Me.socins_family_no_colum, Me.socins_fami_pat_no_colum, Me.IdDataGridViewTextBoxColumn24, Me.SocinsnoDataGridViewTextBoxColumn})
         Me.soc_ins_datalist.DataSource = Me.SocinstblBindingSource
         Me.soc_ins_datalist.Location = New System.Drawing.Point(6, 38)
         Me.soc_ins_datalist.Name = "soc_ins_datalist"
         Me.soc_ins_datalist.RowTemplate.Height = 21
         Me.soc_ins_datalist.Size = New System.Drawing.Size(951, 130)
         Me.soc_ins_datalist.TabIndex = 1
+        '
+        'socins_fsno_colum
+        '
+        Me.socins_fsno_colum.DataSource = Me.FamstrutblBindingSource
+        Me.socins_fsno_colum.DataPropertyName = "soc_ins_fs_no"
+        Me.socins_fsno_colum.DisplayMember = "fam_name"
+        Me.socins_fsno_colum.HeaderText = "対象者"
+        Me.socins_fsno_colum.Name = "socins_fsno_colum"
+        Me.socins_fsno_colum.ValueMember = "fam_name"
+        Me.socins_fsno_colum.Width = 90
+        '
+        'socins_socinsval_colum
+        '
+        Me.socins_socinsval_colum.DataPropertyName = "soc_ins_val"
+        Me.socins_socinsval_colum.HeaderText = "社会保険料"
+        Me.socins_socinsval_colum.Name = "socins_socinsval_colum"
+        Me.socins_socinsval_colum.Width = 78
+        '
+        'socins_growthrate_colum
+        '
+        Me.socins_growthrate_colum.DataPropertyName = "growth_rate"
+        Me.socins_growthrate_colum.HeaderText = "上昇率"
+        Me.socins_growthrate_colum.Name = "socins_growthrate_colum"
+        Me.socins_growthrate_colum.Width = 60
+        '
+        'socins_startage_colum
+        '
+        Me.socins_startage_colum.DataPropertyName = "start_age"
+        Me.socins_startage_colum.HeaderText = "開始年齢"
+        Me.socins_startage_colum.Name = "socins_startage_colum"
+        Me.socins_startage_colum.Width = 66
+        '
+        'socins_endage_colum
+        '
+        Me.socins_endage_colum.DataPropertyName = "end_age"
+        Me.socins_endage_colum.HeaderText = "終了年齢"
+        Me.socins_endage_colum.Name = "socins_endage_colum"
+        Me.socins_endage_colum.Width = 66
+        '
+        'socins_family_no_colum
+        '
+        Me.socins_family_no_colum.DataPropertyName = "family_no"
+        Me.socins_family_no_colum.HeaderText = "family_no"
+        Me.socins_family_no_colum.Name = "socins_family_no_colum"
+        Me.socins_family_no_colum.Visible = False
+        '
+        'socins_fami_pat_no_colum
+        '
+        Me.socins_fami_pat_no_colum.DataPropertyName = "fami_pat_no"
+        Me.socins_fami_pat_no_colum.HeaderText = "fami_pat_no"
+        Me.socins_fami_pat_no_colum.Name = "socins_fami_pat_no_colum"
+        Me.socins_fami_pat_no_colum.Visible = False
+        '
+        'IdDataGridViewTextBoxColumn24
+        '
+        Me.IdDataGridViewTextBoxColumn24.DataPropertyName = "id"
+        Me.IdDataGridViewTextBoxColumn24.HeaderText = "id"
+        Me.IdDataGridViewTextBoxColumn24.Name = "IdDataGridViewTextBoxColumn24"
+        Me.IdDataGridViewTextBoxColumn24.Visible = False
+        '
+        'SocinsnoDataGridViewTextBoxColumn
+        '
+        Me.SocinsnoDataGridViewTextBoxColumn.DataPropertyName = "soc_ins_no"
+        Me.SocinsnoDataGridViewTextBoxColumn.HeaderText = "soc_ins_no"
+        Me.SocinsnoDataGridViewTextBoxColumn.Name = "SocinsnoDataGridViewTextBoxColumn"
+        Me.SocinsnoDataGridViewTextBoxColumn.Visible = False
         '
         'soc_ins_all_panel
         '
@@ -1314,12 +1388,79 @@ Partial Class Form1
         '
         Me.tax_datalist.AllowUserToResizeRows = False
         Me.tax_datalist.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.tax_datalist.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.tax_fsno_colum, Me.tax_taxval_colum, Me.tax_growthrate_colum, Me.tax_startage_colum, Me.tax_endage_colum, Me.tax_family_no_colum, Me.tax_fami_pat_no_colum, Me.IdDataGridViewTextBoxColumn42, Me.TaxnoDataGridViewTextBoxColumn})
         Me.tax_datalist.DataSource = Me.TaxtblBindingSource
         Me.tax_datalist.Location = New System.Drawing.Point(6, 38)
         Me.tax_datalist.Name = "tax_datalist"
         Me.tax_datalist.RowTemplate.Height = 21
         Me.tax_datalist.Size = New System.Drawing.Size(951, 130)
         Me.tax_datalist.TabIndex = 1
+        '
+        'tax_fsno_colum
+        '
+        Me.tax_fsno_colum.DataSource = Me.FamstrutblBindingSource
+        Me.tax_fsno_colum.DataPropertyName = "tax_fs_no"
+        Me.tax_fsno_colum.DisplayMember = "fam_name"
+        Me.tax_fsno_colum.HeaderText = "対象者"
+        Me.tax_fsno_colum.Name = "tax_fsno_colum"
+        Me.tax_fsno_colum.ValueMember = "fam_name"
+        Me.tax_fsno_colum.Width = 90
+        '
+        'tax_taxval_colum
+        '
+        Me.tax_taxval_colum.DataPropertyName = "tax_val"
+        Me.tax_taxval_colum.HeaderText = "税金"
+        Me.tax_taxval_colum.Name = "tax_taxval_colum"
+        Me.tax_taxval_colum.Width = 60
+        '
+        'tax_growthrate_colum
+        '
+        Me.tax_growthrate_colum.DataPropertyName = "growth_rate"
+        Me.tax_growthrate_colum.HeaderText = "上昇率"
+        Me.tax_growthrate_colum.Name = "tax_growthrate_colum"
+        Me.tax_growthrate_colum.Width = 60
+        '
+        'tax_startage_colum
+        '
+        Me.tax_startage_colum.DataPropertyName = "start_age"
+        Me.tax_startage_colum.HeaderText = "開始年齢"
+        Me.tax_startage_colum.Name = "tax_startage_colum"
+        Me.tax_startage_colum.Width = 66
+        '
+        'tax_endage_colum
+        '
+        Me.tax_endage_colum.DataPropertyName = "end_age"
+        Me.tax_endage_colum.HeaderText = "終了年齢"
+        Me.tax_endage_colum.Name = "tax_endage_colum"
+        Me.tax_endage_colum.Width = 66
+        '
+        'tax_family_no_colum
+        '
+        Me.tax_family_no_colum.DataPropertyName = "family_no"
+        Me.tax_family_no_colum.HeaderText = "family_no"
+        Me.tax_family_no_colum.Name = "tax_family_no_colum"
+        Me.tax_family_no_colum.Visible = False
+        '
+        'tax_fami_pat_no_colum
+        '
+        Me.tax_fami_pat_no_colum.DataPropertyName = "fami_pat_no"
+        Me.tax_fami_pat_no_colum.HeaderText = "fami_pat_no"
+        Me.tax_fami_pat_no_colum.Name = "tax_fami_pat_no_colum"
+        Me.tax_fami_pat_no_colum.Visible = False
+        '
+        'IdDataGridViewTextBoxColumn42
+        '
+        Me.IdDataGridViewTextBoxColumn42.DataPropertyName = "id"
+        Me.IdDataGridViewTextBoxColumn42.HeaderText = "id"
+        Me.IdDataGridViewTextBoxColumn42.Name = "IdDataGridViewTextBoxColumn42"
+        Me.IdDataGridViewTextBoxColumn42.Visible = False
+        '
+        'TaxnoDataGridViewTextBoxColumn
+        '
+        Me.TaxnoDataGridViewTextBoxColumn.DataPropertyName = "tax_no"
+        Me.TaxnoDataGridViewTextBoxColumn.HeaderText = "tax_no"
+        Me.TaxnoDataGridViewTextBoxColumn.Name = "TaxnoDataGridViewTextBoxColumn"
+        Me.TaxnoDataGridViewTextBoxColumn.Visible = False
         '
         'tax_all_panel
         '
@@ -1486,7 +1627,7 @@ Partial Class Form1
         Me.payment_panel.Controls.Add(Me.payment_group)
         Me.payment_panel.Location = New System.Drawing.Point(3, 3)
         Me.payment_panel.Name = "payment_panel"
-        Me.payment_panel.Size = New System.Drawing.Size(969, 409)
+        Me.payment_panel.Size = New System.Drawing.Size(969, 275)
         Me.payment_panel.TabIndex = 0
         '
         'payment_group
@@ -1498,7 +1639,7 @@ Partial Class Form1
         Me.payment_group.Controls.Add(Me.payment_all_panel)
         Me.payment_group.Location = New System.Drawing.Point(3, 3)
         Me.payment_group.Name = "payment_group"
-        Me.payment_group.Size = New System.Drawing.Size(963, 399)
+        Me.payment_group.Size = New System.Drawing.Size(963, 265)
         Me.payment_group.TabIndex = 0
         Me.payment_group.TabStop = False
         Me.payment_group.Text = " 支出 "
@@ -1528,11 +1669,12 @@ Partial Class Form1
         Me.payment_datalist.AllowUserToResizeRows = False
         Me.payment_datalist.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.payment_datalist.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.payment_name_colum, Me.payment_value_colum})
-        Me.payment_datalist.Location = New System.Drawing.Point(6, 38)
+        Me.payment_datalist.Location = New System.Drawing.Point(0, 0)
         Me.payment_datalist.Name = "payment_datalist"
         Me.payment_datalist.RowTemplate.Height = 21
-        Me.payment_datalist.Size = New System.Drawing.Size(951, 130)
+        Me.payment_datalist.Size = New System.Drawing.Size(1, 1)
         Me.payment_datalist.TabIndex = 2
+        Me.payment_datalist.Visible = False
         '
         'payment_name_colum
         '
@@ -1562,7 +1704,7 @@ Partial Class Form1
         Me.payment_group_panel.Controls.Add(Me.Conv_goods_cost_panel)
         Me.payment_group_panel.Controls.Add(Me.Food_budget_panel)
         Me.payment_group_panel.Controls.Add(Me.payment_value_panel)
-        Me.payment_group_panel.Location = New System.Drawing.Point(6, 172)
+        Me.payment_group_panel.Location = New System.Drawing.Point(6, 38)
         Me.payment_group_panel.Name = "payment_group_panel"
         Me.payment_group_panel.Size = New System.Drawing.Size(951, 184)
         Me.payment_group_panel.TabIndex = 3
@@ -1867,7 +2009,7 @@ Partial Class Form1
         Me.payment_all_panel.Controls.Add(Me.payment_yearall_label)
         Me.payment_all_panel.Controls.Add(Me.payment_year_all)
         Me.payment_all_panel.Controls.Add(Me.payment_yearall_unit_label)
-        Me.payment_all_panel.Location = New System.Drawing.Point(6, 360)
+        Me.payment_all_panel.Location = New System.Drawing.Point(6, 226)
         Me.payment_all_panel.Name = "payment_all_panel"
         Me.payment_all_panel.Size = New System.Drawing.Size(366, 29)
         Me.payment_all_panel.TabIndex = 4
@@ -1928,7 +2070,7 @@ Partial Class Form1
         '
         'payment_end_panel
         '
-        Me.payment_end_panel.Location = New System.Drawing.Point(3, 416)
+        Me.payment_end_panel.Location = New System.Drawing.Point(3, 282)
         Me.payment_end_panel.Name = "payment_end_panel"
         Me.payment_end_panel.Size = New System.Drawing.Size(969, 2)
         Me.payment_end_panel.TabIndex = 1
@@ -2015,7 +2157,7 @@ Partial Class Form1
         '
         Me.house_datalist.AllowUserToResizeRows = False
         Me.house_datalist.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.house_datalist.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.house_hctypemno_colum, Me.house_houseval_colum, Me.house_houseallval_colum, Me.house_realestateno_colum, Me.house_hhitemmno_colum, Me.house_scheyear_colum, Me.house_scheloc_colum, Me.house_buildtypemno1_colum, Me.house_buildtypemno2_colum, Me.house_scheval_colum, Me.house_downpayment_colum, Me.house_houserepmno_colum, Me.house_payyear_colum, Me.house_interestrate_colum, Me.house_whoaid_colum, Me.house_aidval_colum, Me.house_propertytax_colum, Me.house_parkingfees_colum, Me.house_commonexpenses_colum, Me.house_insurance_colum, Me.houyc_all_value_colum, Me.IdDataGridViewTextBoxColumn15, Me.house_family_no_colum, Me.house_fami_pat_no_colum, Me.HousenoDataGridViewTextBoxColumn})
+        Me.house_datalist.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.house_hctypemno_colum, Me.house_houseval_colum, Me.house_houseallval_colum, Me.house_realestateno_colum, Me.house_hhitemmno_colum, Me.house_scheyear_colum, Me.house_scheloc_colum, Me.house_buildtypemno1_colum, Me.house_buildtypemno2_colum, Me.house_scheval_colum, Me.house_downpayment_colum, Me.house_houserepmno_colum, Me.house_payyear_colum, Me.house_interestrate_colum, Me.house_whoaid_colum, Me.house_aidval_colum, Me.house_propertytax_colum, Me.house_parkingfees_colum, Me.house_commonexpenses_colum, Me.house_insurance_colum, Me.houyc_all_value_colum, Me.IdDataGridViewTextBoxColumn15, Me.house_family_no_colum, Me.house_fami_pat_no_colum, Me.HousenoDataGridViewTextBoxColumn, Me.AllvalDataGridViewTextBoxColumn})
         Me.house_datalist.DataSource = Me.HousetblBindingSource
         Me.house_datalist.Location = New System.Drawing.Point(6, 48)
         Me.house_datalist.Name = "house_datalist"
@@ -2028,10 +2170,10 @@ Partial Class Form1
         Me.house_hctypemno_colum.DataSource = Me.HctypemstBindingSource
         Me.house_hctypemno_colum.DataPropertyName = "hc_type_mno"
         Me.house_hctypemno_colum.DisplayMember = "hc_type"
-        Me.house_hctypemno_colum.HeaderText = "住居"
+        Me.house_hctypemno_colum.HeaderText = "住居形態"
         Me.house_hctypemno_colum.Name = "house_hctypemno_colum"
         Me.house_hctypemno_colum.ValueMember = "hc_type"
-        Me.house_hctypemno_colum.Width = 60
+        Me.house_hctypemno_colum.Width = 66
         '
         'house_houseval_colum
         '
@@ -2043,9 +2185,9 @@ Partial Class Form1
         'house_houseallval_colum
         '
         Me.house_houseallval_colum.DataPropertyName = "house_all_val"
-        Me.house_houseallval_colum.HeaderText = "合計"
+        Me.house_houseallval_colum.HeaderText = "住宅費合計"
         Me.house_houseallval_colum.Name = "house_houseallval_colum"
-        Me.house_houseallval_colum.Width = 60
+        Me.house_houseallval_colum.Width = 78
         '
         'house_realestateno_colum
         '
@@ -2083,17 +2225,17 @@ Partial Class Form1
         Me.house_buildtypemno1_colum.DataSource = Me.Buildtypemst1BindingSource
         Me.house_buildtypemno1_colum.DataPropertyName = "build_type_mno1"
         Me.house_buildtypemno1_colum.DisplayMember = "build_type_name1"
-        Me.house_buildtypemno1_colum.HeaderText = "建物種類"
+        Me.house_buildtypemno1_colum.HeaderText = "建物種類１"
         Me.house_buildtypemno1_colum.Name = "house_buildtypemno1_colum"
         Me.house_buildtypemno1_colum.ValueMember = "build_type_name1"
-        Me.house_buildtypemno1_colum.Width = 66
+        Me.house_buildtypemno1_colum.Width = 78
         '
         'house_buildtypemno2_colum
         '
         Me.house_buildtypemno2_colum.DataSource = Me.Buildtypemst2BindingSource
         Me.house_buildtypemno2_colum.DataPropertyName = "build_type_mno2"
         Me.house_buildtypemno2_colum.DisplayMember = "build_type_name2"
-        Me.house_buildtypemno2_colum.HeaderText = "新築・中古"
+        Me.house_buildtypemno2_colum.HeaderText = "建物種類２"
         Me.house_buildtypemno2_colum.Name = "house_buildtypemno2_colum"
         Me.house_buildtypemno2_colum.ValueMember = "build_type_name2"
         Me.house_buildtypemno2_colum.Width = 78
@@ -2101,9 +2243,9 @@ Partial Class Form1
         'house_scheval_colum
         '
         Me.house_scheval_colum.DataPropertyName = "sche_val"
-        Me.house_scheval_colum.HeaderText = "予定額"
+        Me.house_scheval_colum.HeaderText = "予定価格"
         Me.house_scheval_colum.Name = "house_scheval_colum"
-        Me.house_scheval_colum.Width = 60
+        Me.house_scheval_colum.Width = 66
         '
         'house_downpayment_colum
         '
@@ -2181,9 +2323,9 @@ Partial Class Form1
         'houyc_all_value_colum
         '
         Me.houyc_all_value_colum.DataPropertyName = "all_expenses"
-        Me.houyc_all_value_colum.HeaderText = "all_expenses"
+        Me.houyc_all_value_colum.HeaderText = "総額"
         Me.houyc_all_value_colum.Name = "houyc_all_value_colum"
-        Me.houyc_all_value_colum.Width = 90
+        Me.houyc_all_value_colum.Width = 60
         '
         'IdDataGridViewTextBoxColumn15
         '
@@ -2212,6 +2354,13 @@ Partial Class Form1
         Me.HousenoDataGridViewTextBoxColumn.HeaderText = "house_no"
         Me.HousenoDataGridViewTextBoxColumn.Name = "HousenoDataGridViewTextBoxColumn"
         Me.HousenoDataGridViewTextBoxColumn.Visible = False
+        '
+        'AllvalDataGridViewTextBoxColumn
+        '
+        Me.AllvalDataGridViewTextBoxColumn.DataPropertyName = "all_val"
+        Me.AllvalDataGridViewTextBoxColumn.HeaderText = "総額"
+        Me.AllvalDataGridViewTextBoxColumn.Name = "AllvalDataGridViewTextBoxColumn"
+        Me.AllvalDataGridViewTextBoxColumn.Visible = False
         '
         'house_all_panel
         '
@@ -2296,44 +2445,44 @@ Partial Class Form1
         'durablegoods_mno_colum
         '
         Me.durablegoods_mno_colum.DataPropertyName = "durable_goods_name"
-        Me.durablegoods_mno_colum.HeaderText = "品目"
+        Me.durablegoods_mno_colum.HeaderText = "項目"
         Me.durablegoods_mno_colum.Name = "durablegoods_mno_colum"
         Me.durablegoods_mno_colum.Width = 60
         '
         'durablegoods_buyschetime_colum
         '
         Me.durablegoods_buyschetime_colum.DataPropertyName = "buy_sche_time"
-        Me.durablegoods_buyschetime_colum.HeaderText = "購入予定"
+        Me.durablegoods_buyschetime_colum.HeaderText = "購入予定年次"
         Me.durablegoods_buyschetime_colum.Name = "durablegoods_buyschetime_colum"
-        Me.durablegoods_buyschetime_colum.Width = 66
+        Me.durablegoods_buyschetime_colum.Width = 90
         '
         'durablegoods_buybudget_colum
         '
         Me.durablegoods_buybudget_colum.DataPropertyName = "buy_budget"
-        Me.durablegoods_buybudget_colum.HeaderText = "予算"
+        Me.durablegoods_buybudget_colum.HeaderText = "予算額"
         Me.durablegoods_buybudget_colum.Name = "durablegoods_buybudget_colum"
         Me.durablegoods_buybudget_colum.Width = 60
         '
         'durablegoods_constiming_colum
         '
         Me.durablegoods_constiming_colum.DataPropertyName = "cons_timing"
-        Me.durablegoods_constiming_colum.HeaderText = "買替周期"
+        Me.durablegoods_constiming_colum.HeaderText = "購入時期"
         Me.durablegoods_constiming_colum.Name = "durablegoods_constiming_colum"
         Me.durablegoods_constiming_colum.Width = 66
         '
         'durablegoods_consendage_colum
         '
         Me.durablegoods_consendage_colum.DataPropertyName = "cons_endage"
-        Me.durablegoods_consendage_colum.HeaderText = "終了年齢"
+        Me.durablegoods_consendage_colum.HeaderText = "継続終了年齢"
         Me.durablegoods_consendage_colum.Name = "durablegoods_consendage_colum"
-        Me.durablegoods_consendage_colum.Width = 66
+        Me.durablegoods_consendage_colum.Width = 90
         '
         'durablegoods_allvalue_colum
         '
         Me.durablegoods_allvalue_colum.DataPropertyName = "buy_val"
-        Me.durablegoods_allvalue_colum.HeaderText = "合計"
+        Me.durablegoods_allvalue_colum.HeaderText = "購入予算計"
         Me.durablegoods_allvalue_colum.Name = "durablegoods_allvalue_colum"
-        Me.durablegoods_allvalue_colum.Width = 60
+        Me.durablegoods_allvalue_colum.Width = 78
         '
         'IdDataGridViewTextBoxColumn14
         '
@@ -2446,44 +2595,44 @@ Partial Class Form1
         'leisure_name_colum
         '
         Me.leisure_name_colum.DataPropertyName = "leisure_name"
-        Me.leisure_name_colum.HeaderText = "項目"
+        Me.leisure_name_colum.HeaderText = "レジャー資金"
         Me.leisure_name_colum.Name = "leisure_name_colum"
-        Me.leisure_name_colum.Width = 60
+        Me.leisure_name_colum.Width = 90
         '
         'leisure_buyschetime_colum
         '
         Me.leisure_buyschetime_colum.DataPropertyName = "buy_sche_time"
-        Me.leisure_buyschetime_colum.HeaderText = "購入予定"
+        Me.leisure_buyschetime_colum.HeaderText = "購入予定年次"
         Me.leisure_buyschetime_colum.Name = "leisure_buyschetime_colum"
-        Me.leisure_buyschetime_colum.Width = 66
+        Me.leisure_buyschetime_colum.Width = 90
         '
         'leisure_buybudget_colum
         '
         Me.leisure_buybudget_colum.DataPropertyName = "buy_budget"
-        Me.leisure_buybudget_colum.HeaderText = "予算"
+        Me.leisure_buybudget_colum.HeaderText = "予算額"
         Me.leisure_buybudget_colum.Name = "leisure_buybudget_colum"
         Me.leisure_buybudget_colum.Width = 60
         '
         'leisure_constiming_colum
         '
         Me.leisure_constiming_colum.DataPropertyName = "cons_timing"
-        Me.leisure_constiming_colum.HeaderText = "買替周期"
+        Me.leisure_constiming_colum.HeaderText = "購入時期"
         Me.leisure_constiming_colum.Name = "leisure_constiming_colum"
         Me.leisure_constiming_colum.Width = 66
         '
         'leisure_consendage_colum
         '
         Me.leisure_consendage_colum.DataPropertyName = "cons_endage"
-        Me.leisure_consendage_colum.HeaderText = "終了年齢"
+        Me.leisure_consendage_colum.HeaderText = "継続終了年齢"
         Me.leisure_consendage_colum.Name = "leisure_consendage_colum"
-        Me.leisure_consendage_colum.Width = 66
+        Me.leisure_consendage_colum.Width = 90
         '
         'leisure_allvalue_colum
         '
         Me.leisure_allvalue_colum.DataPropertyName = "buy_val"
-        Me.leisure_allvalue_colum.HeaderText = "合計"
+        Me.leisure_allvalue_colum.HeaderText = "購入予算計"
         Me.leisure_allvalue_colum.Name = "leisure_allvalue_colum"
-        Me.leisure_allvalue_colum.Width = 60
+        Me.leisure_allvalue_colum.Width = 78
         '
         'IdDataGridViewTextBoxColumn13
         '
@@ -2684,8 +2833,8 @@ Partial Class Form1
         '
         'child_lifeeve_tab_panel
         '
-        Me.child_lifeeve_tab_panel.Controls.Add(Me.child_edu_panel)
         Me.child_lifeeve_tab_panel.Controls.Add(Me.child_mar_panel)
+        Me.child_lifeeve_tab_panel.Controls.Add(Me.child_edu_panel)
         Me.child_lifeeve_tab_panel.Dock = System.Windows.Forms.DockStyle.Fill
         Me.child_lifeeve_tab_panel.AutoScroll = True
         Me.child_lifeeve_tab_panel.Name = "child_lifeeve_tab_panel"
@@ -2693,28 +2842,36 @@ Partial Class Form1
         '
         'child_edu_panel
         '
+        Me.child_edu_panel.AutoSize = True
+        Me.child_edu_panel.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
         Me.child_edu_panel.Controls.Add(Me.child_edu_group)
+        Me.child_edu_panel.Dock = System.Windows.Forms.DockStyle.Top
         Me.child_edu_panel.Location = New System.Drawing.Point(3, 3)
         Me.child_edu_panel.Name = "child_edu_panel"
+        Me.child_edu_panel.Padding = New System.Windows.Forms.Padding(3, 3, 3, 3)
         Me.child_edu_panel.Size = New System.Drawing.Size(969, 1111)
         Me.child_edu_panel.TabIndex = 0
         '
         'child_edu_group
         '
+        Me.child_edu_group.AutoSize = True
+        Me.child_edu_group.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
         Me.child_edu_group.Controls.Add(Me.child_edu_chk)
         Me.child_edu_group.Controls.Add(Me.child_edu_kind_att_label)
         Me.child_edu_group.Controls.Add(Me.Label1)
-        Me.child_edu_group.Controls.Add(Me.chi_edu3)
-        Me.child_edu_group.Controls.Add(Me.chi_edu1)
-        Me.child_edu_group.Controls.Add(Me.chi_edu2)
-        Me.child_edu_group.Controls.Add(Me.chi_edu4)
-        Me.child_edu_group.Controls.Add(Me.chi_edu5)
-        Me.child_edu_group.Controls.Add(Me.chi_edu6)
-        Me.child_edu_group.Controls.Add(Me.chi_edu7)
-        Me.child_edu_group.Controls.Add(Me.chi_edu8)
         Me.child_edu_group.Controls.Add(Me.child_edu_all_panel)
+        Me.child_edu_group.Controls.Add(Me.chi_edu8)
+        Me.child_edu_group.Controls.Add(Me.chi_edu7)
+        Me.child_edu_group.Controls.Add(Me.chi_edu6)
+        Me.child_edu_group.Controls.Add(Me.chi_edu5)
+        Me.child_edu_group.Controls.Add(Me.chi_edu4)
+        Me.child_edu_group.Controls.Add(Me.chi_edu3)
+        Me.child_edu_group.Controls.Add(Me.chi_edu2)
+        Me.child_edu_group.Controls.Add(Me.chi_edu1)
+        Me.child_edu_group.Dock = System.Windows.Forms.DockStyle.Top
         Me.child_edu_group.Location = New System.Drawing.Point(3, 3)
         Me.child_edu_group.Name = "child_edu_group"
+        Me.child_edu_group.Padding = New System.Windows.Forms.Padding(6, 25, 6, 6)
         Me.child_edu_group.Size = New System.Drawing.Size(963, 1101)
         Me.child_edu_group.TabIndex = 0
         Me.child_edu_group.TabStop = False
@@ -2749,490 +2906,6 @@ Partial Class Form1
         Me.Label1.TabIndex = 2
         Me.Label1.Visible = False
         '
-        'chi_edu3
-        '
-        Me.chi_edu3.Controls.Add(Me.chi_edu_grade_label3)
-        Me.chi_edu3.Controls.Add(Me.chi_edu_year_label3)
-        Me.chi_edu3.Controls.Add(Me.chi_edu_year_text3)
-        Me.chi_edu3.Controls.Add(Me.chi_edu_status_label3)
-        Me.chi_edu3.Controls.Add(Me.chi_edu_status_combo3)
-        Me.chi_edu3.Controls.Add(Me.chi_edu_fs_age_label3)
-        Me.chi_edu3.Controls.Add(Me.chi_edu_age_label3)
-        Me.chi_edu3.Controls.Add(Me.chi_edu_fsno_label3)
-        Me.chi_edu3.Controls.Add(Me.chi_edu_fsno_text3)
-        Me.chi_edu3.Controls.Add(Me.chi_edu_school_val_panel3)
-        Me.chi_edu3.Controls.Add(Me.chi_edu_school_type_panel3)
-        Me.chi_edu3.Controls.Add(Me.chi_edu_all_val_panel3)
-        Me.chi_edu3.Location = New System.Drawing.Point(6, 38)
-        Me.chi_edu3.Name = "chi_edu3"
-        Me.chi_edu3.Size = New System.Drawing.Size(951, 124)
-        Me.chi_edu3.TabIndex = 3
-        '
-        'chi_edu_grade_label3
-        '
-        Me.chi_edu_grade_label3.AutoSize = True
-        Me.chi_edu_grade_label3.Location = New System.Drawing.Point(413, 8)
-        Me.chi_edu_grade_label3.Name = "chi_edu_grade_label3"
-        Me.chi_edu_grade_label3.Size = New System.Drawing.Size(30, 12)
-        Me.chi_edu_grade_label3.TabIndex = 0
-        Me.chi_edu_grade_label3.Text = "年生"
-        '
-        'chi_edu_year_label3
-        '
-        Me.chi_edu_year_label3.AutoSize = True
-        Me.chi_edu_year_label3.Location = New System.Drawing.Point(351, 8)
-        Me.chi_edu_year_label3.Name = "chi_edu_year_label3"
-        Me.chi_edu_year_label3.Size = New System.Drawing.Size(30, 12)
-        Me.chi_edu_year_label3.TabIndex = 1
-        Me.chi_edu_year_label3.Text = "学年"
-        '
-        'chi_edu_year_text3
-        '
-        Me.chi_edu_year_text3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Child_edu_tbl3BindingSource, "sch_status_grade", True))
-        Me.chi_edu_year_text3.Location = New System.Drawing.Point(387, 8)
-        Me.chi_edu_year_text3.Name = "chi_edu_year_text3"
-        Me.chi_edu_year_text3.Size = New System.Drawing.Size(20, 12)
-        Me.chi_edu_year_text3.TabIndex = 2
-        '
-        'chi_edu_status_label3
-        '
-        Me.chi_edu_status_label3.AutoSize = True
-        Me.chi_edu_status_label3.Location = New System.Drawing.Point(229, 8)
-        Me.chi_edu_status_label3.Name = "chi_edu_status_label3"
-        Me.chi_edu_status_label3.Size = New System.Drawing.Size(50, 12)
-        Me.chi_edu_status_label3.TabIndex = 3
-        Me.chi_edu_status_label3.Text = "就学状況"
-        '
-        'chi_edu_status_combo3
-        '
-        Me.chi_edu_status_combo3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Child_edu_tbl3BindingSource, "sch_status_mno", True))
-        Me.chi_edu_status_combo3.Location = New System.Drawing.Point(285, 8)
-        Me.chi_edu_status_combo3.Name = "chi_edu_status_combo3"
-        Me.chi_edu_status_combo3.Size = New System.Drawing.Size(60, 12)
-        Me.chi_edu_status_combo3.TabIndex = 4
-        '
-        'chi_edu_fs_age_label3
-        '
-        Me.chi_edu_fs_age_label3.AutoSize = True
-        Me.chi_edu_fs_age_label3.Location = New System.Drawing.Point(183, 8)
-        Me.chi_edu_fs_age_label3.Name = "chi_edu_fs_age_label3"
-        Me.chi_edu_fs_age_label3.Size = New System.Drawing.Size(40, 12)
-        Me.chi_edu_fs_age_label3.TabIndex = 5
-        '
-        'chi_edu_age_label3
-        '
-        Me.chi_edu_age_label3.AutoSize = True
-        Me.chi_edu_age_label3.Location = New System.Drawing.Point(147, 8)
-        Me.chi_edu_age_label3.Name = "chi_edu_age_label3"
-        Me.chi_edu_age_label3.Size = New System.Drawing.Size(30, 12)
-        Me.chi_edu_age_label3.TabIndex = 6
-        Me.chi_edu_age_label3.Text = "年齢"
-        '
-        'chi_edu_fsno_label3
-        '
-        Me.chi_edu_fsno_label3.AutoSize = True
-        Me.chi_edu_fsno_label3.Location = New System.Drawing.Point(5, 8)
-        Me.chi_edu_fsno_label3.Name = "chi_edu_fsno_label3"
-        Me.chi_edu_fsno_label3.Size = New System.Drawing.Size(40, 12)
-        Me.chi_edu_fsno_label3.TabIndex = 7
-        Me.chi_edu_fsno_label3.Text = "お子様"
-        '
-        'chi_edu_fsno_text3
-        '
-        Me.chi_edu_fsno_text3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Child_edu_tbl3BindingSource, "child_edu_fs_no", True))
-        Me.chi_edu_fsno_text3.Location = New System.Drawing.Point(51, 8)
-        Me.chi_edu_fsno_text3.Name = "chi_edu_fsno_text3"
-        Me.chi_edu_fsno_text3.Size = New System.Drawing.Size(90, 12)
-        Me.chi_edu_fsno_text3.TabIndex = 8
-        '
-        'chi_edu_school_val_panel3
-        '
-        Me.chi_edu_school_val_panel3.Controls.Add(Me.chi_edu_kind_school_val3)
-        Me.chi_edu_school_val_panel3.Controls.Add(Me.chi_edu_colleges_val_label3)
-        Me.chi_edu_school_val_panel3.Controls.Add(Me.chi_edu_college_val_det_btn3)
-        Me.chi_edu_school_val_panel3.Controls.Add(Me.chi_edu_college_val_label3)
-        Me.chi_edu_school_val_panel3.Controls.Add(Me.chi_edu_high_val_det_btn3)
-        Me.chi_edu_school_val_panel3.Controls.Add(Me.chi_edu_high_val_label3)
-        Me.chi_edu_school_val_panel3.Controls.Add(Me.chi_edu_mid_val_det_btn3)
-        Me.chi_edu_school_val_panel3.Controls.Add(Me.chi_edu_mid_val_label3)
-        Me.chi_edu_school_val_panel3.Controls.Add(Me.chi_edu_ele_val_det_btn3)
-        Me.chi_edu_school_val_panel3.Controls.Add(Me.chi_edu_ele_val_label3)
-        Me.chi_edu_school_val_panel3.Controls.Add(Me.chi_edu_kind_val_det_btn3)
-        Me.chi_edu_school_val_panel3.Controls.Add(Me.chi_edu_kind_val_label3)
-        Me.chi_edu_school_val_panel3.Controls.Add(Me.chi_edu_school_val_label3)
-        Me.chi_edu_school_val_panel3.Controls.Add(Me.chi_edu_high_school_val3)
-        Me.chi_edu_school_val_panel3.Controls.Add(Me.chi_edu_college_school_val3)
-        Me.chi_edu_school_val_panel3.Controls.Add(Me.chi_edu_ele_school_val3)
-        Me.chi_edu_school_val_panel3.Controls.Add(Me.chi_edu_all_val_label3)
-        Me.chi_edu_school_val_panel3.Controls.Add(Me.chi_edu_mid_school_val3)
-        Me.chi_edu_school_val_panel3.Controls.Add(Me.chi_edu_school_test_val_btn3)
-        Me.chi_edu_school_val_panel3.Location = New System.Drawing.Point(3, 74)
-        Me.chi_edu_school_val_panel3.Name = "chi_edu_school_val_panel3"
-        Me.chi_edu_school_val_panel3.Size = New System.Drawing.Size(845, 46)
-        Me.chi_edu_school_val_panel3.TabIndex = 9
-        '
-        'chi_edu_kind_school_val3
-        '
-        Me.chi_edu_kind_school_val3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Child_edu_tbl3BindingSource, "kind_school_val", True))
-        Me.chi_edu_kind_school_val3.Location = New System.Drawing.Point(70, 19)
-        Me.chi_edu_kind_school_val3.Name = "chi_edu_kind_school_val3"
-        Me.chi_edu_kind_school_val3.Size = New System.Drawing.Size(58, 19)
-        Me.chi_edu_kind_school_val3.TabIndex = 0
-        '
-        'chi_edu_colleges_val_label3
-        '
-        Me.chi_edu_colleges_val_label3.AutoSize = True
-        Me.chi_edu_colleges_val_label3.Location = New System.Drawing.Point(620, 3)
-        Me.chi_edu_colleges_val_label3.Name = "chi_edu_colleges_val_label3"
-        Me.chi_edu_colleges_val_label3.Size = New System.Drawing.Size(100, 12)
-        Me.chi_edu_colleges_val_label3.TabIndex = 1
-        Me.chi_edu_colleges_val_label3.Text = "大学等"
-        '
-        'chi_edu_college_val_det_btn3
-        '
-        Me.chi_edu_college_val_det_btn3.Location = New System.Drawing.Point(570, 18)
-        Me.chi_edu_college_val_det_btn3.Name = "chi_edu_college_val_det_btn3"
-        Me.chi_edu_college_val_det_btn3.Size = New System.Drawing.Size(40, 21)
-        Me.chi_edu_college_val_det_btn3.TabIndex = 2
-        Me.chi_edu_college_val_det_btn3.Text = "詳細"
-        Me.chi_edu_college_val_det_btn3.UseVisualStyleBackColor = True
-        '
-        'chi_edu_college_val_label3
-        '
-        Me.chi_edu_college_val_label3.AutoSize = True
-        Me.chi_edu_college_val_label3.Location = New System.Drawing.Point(510, 3)
-        Me.chi_edu_college_val_label3.Name = "chi_edu_college_val_label3"
-        Me.chi_edu_college_val_label3.Size = New System.Drawing.Size(100, 12)
-        Me.chi_edu_college_val_label3.TabIndex = 3
-        Me.chi_edu_college_val_label3.Text = "大学"
-        '
-        'chi_edu_high_val_det_btn3
-        '
-        Me.chi_edu_high_val_det_btn3.Location = New System.Drawing.Point(460, 18)
-        Me.chi_edu_high_val_det_btn3.Name = "chi_edu_high_val_det_btn3"
-        Me.chi_edu_high_val_det_btn3.Size = New System.Drawing.Size(40, 21)
-        Me.chi_edu_high_val_det_btn3.TabIndex = 4
-        Me.chi_edu_high_val_det_btn3.Text = "詳細"
-        Me.chi_edu_high_val_det_btn3.UseVisualStyleBackColor = True
-        '
-        'chi_edu_high_val_label3
-        '
-        Me.chi_edu_high_val_label3.AutoSize = True
-        Me.chi_edu_high_val_label3.Location = New System.Drawing.Point(400, 3)
-        Me.chi_edu_high_val_label3.Name = "chi_edu_high_val_label3"
-        Me.chi_edu_high_val_label3.Size = New System.Drawing.Size(100, 12)
-        Me.chi_edu_high_val_label3.TabIndex = 5
-        Me.chi_edu_high_val_label3.Text = "高校"
-        '
-        'chi_edu_mid_val_det_btn3
-        '
-        Me.chi_edu_mid_val_det_btn3.Location = New System.Drawing.Point(350, 18)
-        Me.chi_edu_mid_val_det_btn3.Name = "chi_edu_mid_val_det_btn3"
-        Me.chi_edu_mid_val_det_btn3.Size = New System.Drawing.Size(40, 21)
-        Me.chi_edu_mid_val_det_btn3.TabIndex = 6
-        Me.chi_edu_mid_val_det_btn3.Text = "詳細"
-        Me.chi_edu_mid_val_det_btn3.UseVisualStyleBackColor = True
-        '
-        'chi_edu_mid_val_label3
-        '
-        Me.chi_edu_mid_val_label3.AutoSize = True
-        Me.chi_edu_mid_val_label3.Location = New System.Drawing.Point(290, 3)
-        Me.chi_edu_mid_val_label3.Name = "chi_edu_mid_val_label3"
-        Me.chi_edu_mid_val_label3.Size = New System.Drawing.Size(100, 12)
-        Me.chi_edu_mid_val_label3.TabIndex = 7
-        Me.chi_edu_mid_val_label3.Text = "中学校"
-        '
-        'chi_edu_ele_val_det_btn3
-        '
-        Me.chi_edu_ele_val_det_btn3.Location = New System.Drawing.Point(240, 18)
-        Me.chi_edu_ele_val_det_btn3.Name = "chi_edu_ele_val_det_btn3"
-        Me.chi_edu_ele_val_det_btn3.Size = New System.Drawing.Size(40, 21)
-        Me.chi_edu_ele_val_det_btn3.TabIndex = 8
-        Me.chi_edu_ele_val_det_btn3.Text = "詳細"
-        Me.chi_edu_ele_val_det_btn3.UseVisualStyleBackColor = True
-        '
-        'chi_edu_ele_val_label3
-        '
-        Me.chi_edu_ele_val_label3.AutoSize = True
-        Me.chi_edu_ele_val_label3.Location = New System.Drawing.Point(180, 3)
-        Me.chi_edu_ele_val_label3.Name = "chi_edu_ele_val_label3"
-        Me.chi_edu_ele_val_label3.Size = New System.Drawing.Size(100, 12)
-        Me.chi_edu_ele_val_label3.TabIndex = 9
-        Me.chi_edu_ele_val_label3.Text = "小学校"
-        '
-        'chi_edu_kind_val_det_btn3
-        '
-        Me.chi_edu_kind_val_det_btn3.Location = New System.Drawing.Point(130, 18)
-        Me.chi_edu_kind_val_det_btn3.Name = "chi_edu_kind_val_det_btn3"
-        Me.chi_edu_kind_val_det_btn3.Size = New System.Drawing.Size(40, 21)
-        Me.chi_edu_kind_val_det_btn3.TabIndex = 10
-        Me.chi_edu_kind_val_det_btn3.Text = "詳細"
-        Me.chi_edu_kind_val_det_btn3.UseVisualStyleBackColor = True
-        '
-        'chi_edu_kind_val_label3
-        '
-        Me.chi_edu_kind_val_label3.AutoSize = True
-        Me.chi_edu_kind_val_label3.Location = New System.Drawing.Point(70, 3)
-        Me.chi_edu_kind_val_label3.Name = "chi_edu_kind_val_label3"
-        Me.chi_edu_kind_val_label3.Size = New System.Drawing.Size(100, 12)
-        Me.chi_edu_kind_val_label3.TabIndex = 11
-        Me.chi_edu_kind_val_label3.Text = "幼稚園"
-        '
-        'chi_edu_school_val_label3
-        '
-        Me.chi_edu_school_val_label3.AutoSize = True
-        Me.chi_edu_school_val_label3.Location = New System.Drawing.Point(5, 24)
-        Me.chi_edu_school_val_label3.Name = "chi_edu_school_val_label3"
-        Me.chi_edu_school_val_label3.Size = New System.Drawing.Size(60, 12)
-        Me.chi_edu_school_val_label3.TabIndex = 12
-        Me.chi_edu_school_val_label3.Text = "教育費"
-        '
-        'chi_edu_high_school_val3
-        '
-        Me.chi_edu_high_school_val3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Child_edu_tbl3BindingSource, "high_school_val", True))
-        Me.chi_edu_high_school_val3.Location = New System.Drawing.Point(400, 19)
-        Me.chi_edu_high_school_val3.Name = "chi_edu_high_school_val3"
-        Me.chi_edu_high_school_val3.Size = New System.Drawing.Size(58, 19)
-        Me.chi_edu_high_school_val3.TabIndex = 13
-        '
-        'chi_edu_college_school_val3
-        '
-        Me.chi_edu_college_school_val3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Child_edu_tbl3BindingSource, "univ_school_val", True))
-        Me.chi_edu_college_school_val3.Location = New System.Drawing.Point(510, 19)
-        Me.chi_edu_college_school_val3.Name = "chi_edu_college_school_val3"
-        Me.chi_edu_college_school_val3.Size = New System.Drawing.Size(58, 19)
-        Me.chi_edu_college_school_val3.TabIndex = 14
-        '
-        'chi_edu_ele_school_val3
-        '
-        Me.chi_edu_ele_school_val3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Child_edu_tbl3BindingSource, "ele_school_val", True))
-        Me.chi_edu_ele_school_val3.Location = New System.Drawing.Point(180, 19)
-        Me.chi_edu_ele_school_val3.Name = "chi_edu_ele_school_val3"
-        Me.chi_edu_ele_school_val3.Size = New System.Drawing.Size(58, 19)
-        Me.chi_edu_ele_school_val3.TabIndex = 15
-        '
-        'chi_edu_all_val_label3
-        '
-        Me.chi_edu_all_val_label3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Child_edu_tbl3BindingSource, "all_val", True))
-        Me.chi_edu_all_val_label3.Location = New System.Drawing.Point(3, 17)
-        Me.chi_edu_all_val_label3.Name = "chi_edu_all_val_label3"
-        Me.chi_edu_all_val_label3.Size = New System.Drawing.Size(80, 12)
-        Me.chi_edu_all_val_label3.TabIndex = 16
-        '
-        'chi_edu_mid_school_val3
-        '
-        Me.chi_edu_mid_school_val3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Child_edu_tbl3BindingSource, "mid_school_val", True))
-        Me.chi_edu_mid_school_val3.Location = New System.Drawing.Point(290, 19)
-        Me.chi_edu_mid_school_val3.Name = "chi_edu_mid_school_val3"
-        Me.chi_edu_mid_school_val3.Size = New System.Drawing.Size(58, 19)
-        Me.chi_edu_mid_school_val3.TabIndex = 17
-        '
-        'chi_edu_school_test_val_btn3
-        '
-        Me.chi_edu_school_test_val_btn3.Location = New System.Drawing.Point(620, 17)
-        Me.chi_edu_school_test_val_btn3.Name = "chi_edu_school_test_val_btn3"
-        Me.chi_edu_school_test_val_btn3.Size = New System.Drawing.Size(100, 23)
-        Me.chi_edu_school_test_val_btn3.TabIndex = 18
-        Me.chi_edu_school_test_val_btn3.Text = "教育費参考資料"
-        Me.chi_edu_school_test_val_btn3.UseVisualStyleBackColor = True
-        '
-        'chi_edu_school_type_panel3
-        '
-        Me.chi_edu_school_type_panel3.Controls.Add(Me.chi_edu_area_mno3)
-        Me.chi_edu_school_type_panel3.Controls.Add(Me.chi_edu_area_label3)
-        Me.chi_edu_school_type_panel3.Controls.Add(Me.chi_edu_study_mno3)
-        Me.chi_edu_school_type_panel3.Controls.Add(Me.chi_edu_colleges_label3)
-        Me.chi_edu_school_type_panel3.Controls.Add(Me.chi_edu_college_mno3)
-        Me.chi_edu_school_type_panel3.Controls.Add(Me.chi_edu_high_school_mno3)
-        Me.chi_edu_school_type_panel3.Controls.Add(Me.chi_edu_mid_school_mno3)
-        Me.chi_edu_school_type_panel3.Controls.Add(Me.chi_edu_ele_school_mno3)
-        Me.chi_edu_school_type_panel3.Controls.Add(Me.chi_edu_kind_school_mno3)
-        Me.chi_edu_school_type_panel3.Controls.Add(Me.chi_edu_school_type_label3)
-        Me.chi_edu_school_type_panel3.Controls.Add(Me.chi_edu_college_label3)
-        Me.chi_edu_school_type_panel3.Controls.Add(Me.chi_edu_high_school_label3)
-        Me.chi_edu_school_type_panel3.Controls.Add(Me.chi_edu_mid_school_label3)
-        Me.chi_edu_school_type_panel3.Controls.Add(Me.chi_edu_ele_school_label3)
-        Me.chi_edu_school_type_panel3.Controls.Add(Me.chi_edu_kind_school_label3)
-        Me.chi_edu_school_type_panel3.Location = New System.Drawing.Point(3, 26)
-        Me.chi_edu_school_type_panel3.Name = "chi_edu_school_type_panel3"
-        Me.chi_edu_school_type_panel3.Size = New System.Drawing.Size(941, 46)
-        Me.chi_edu_school_type_panel3.TabIndex = 10
-        '
-        'chi_edu_area_mno3
-        '
-        Me.chi_edu_area_mno3.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Child_edu_tbl3BindingSource, "area_mno", True))
-        Me.chi_edu_area_mno3.DataSource = Me.Areamst2BindingSource
-        Me.chi_edu_area_mno3.DisplayMember = "area_name"
-        Me.chi_edu_area_mno3.FormattingEnabled = True
-        Me.chi_edu_area_mno3.Location = New System.Drawing.Point(730, 19)
-        Me.chi_edu_area_mno3.Name = "chi_edu_area_mno3"
-        Me.chi_edu_area_mno3.Size = New System.Drawing.Size(100, 20)
-        Me.chi_edu_area_mno3.TabIndex = 0
-        '
-        'chi_edu_area_label3
-        '
-        Me.chi_edu_area_label3.AutoSize = True
-        Me.chi_edu_area_label3.Location = New System.Drawing.Point(730, 3)
-        Me.chi_edu_area_label3.Name = "chi_edu_area_label3"
-        Me.chi_edu_area_label3.Size = New System.Drawing.Size(100, 12)
-        Me.chi_edu_area_label3.TabIndex = 1
-        Me.chi_edu_area_label3.Text = "住まい"
-        '
-        'chi_edu_study_mno3
-        '
-        Me.chi_edu_study_mno3.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Child_edu_tbl3BindingSource, "study_mno", True))
-        Me.chi_edu_study_mno3.DataSource = Me.Studymst2BindingSource
-        Me.chi_edu_study_mno3.DisplayMember = "study_name"
-        Me.chi_edu_study_mno3.FormattingEnabled = True
-        Me.chi_edu_study_mno3.Location = New System.Drawing.Point(620, 19)
-        Me.chi_edu_study_mno3.Name = "chi_edu_study_mno3"
-        Me.chi_edu_study_mno3.Size = New System.Drawing.Size(100, 20)
-        Me.chi_edu_study_mno3.TabIndex = 2
-        '
-        'chi_edu_colleges_label3
-        '
-        Me.chi_edu_colleges_label3.AutoSize = True
-        Me.chi_edu_colleges_label3.Location = New System.Drawing.Point(620, 3)
-        Me.chi_edu_colleges_label3.Name = "chi_edu_colleges_label3"
-        Me.chi_edu_colleges_label3.Size = New System.Drawing.Size(100, 12)
-        Me.chi_edu_colleges_label3.TabIndex = 3
-        Me.chi_edu_colleges_label3.Text = "学部"
-        '
-        'chi_edu_college_mno3
-        '
-        Me.chi_edu_college_mno3.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Child_edu_tbl3BindingSource, "collenge_mno", True))
-        Me.chi_edu_college_mno3.DataSource = Me.Collengemst2BindingSource
-        Me.chi_edu_college_mno3.DisplayMember = "collenge_name"
-        Me.chi_edu_college_mno3.FormattingEnabled = True
-        Me.chi_edu_college_mno3.Location = New System.Drawing.Point(510, 19)
-        Me.chi_edu_college_mno3.Name = "chi_edu_college_mno3"
-        Me.chi_edu_college_mno3.Size = New System.Drawing.Size(100, 20)
-        Me.chi_edu_college_mno3.TabIndex = 4
-        '
-        'chi_edu_high_school_mno3
-        '
-        Me.chi_edu_high_school_mno3.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Child_edu_tbl3BindingSource, "high_school_mno", True))
-        Me.chi_edu_high_school_mno3.DataSource = Me.Schoolmst2BindingSource1
-        Me.chi_edu_high_school_mno3.DisplayMember = "school_name"
-        Me.chi_edu_high_school_mno3.FormattingEnabled = True
-        Me.chi_edu_high_school_mno3.Location = New System.Drawing.Point(400, 19)
-        Me.chi_edu_high_school_mno3.Name = "chi_edu_high_school_mno3"
-        Me.chi_edu_high_school_mno3.Size = New System.Drawing.Size(100, 20)
-        Me.chi_edu_high_school_mno3.TabIndex = 5
-        '
-        'chi_edu_mid_school_mno3
-        '
-        Me.chi_edu_mid_school_mno3.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Child_edu_tbl3BindingSource, "mid_school_mno", True))
-        Me.chi_edu_mid_school_mno3.DataSource = Me.Schoolmst12BindingSource
-        Me.chi_edu_mid_school_mno3.DisplayMember = "school_name"
-        Me.chi_edu_mid_school_mno3.FormattingEnabled = True
-        Me.chi_edu_mid_school_mno3.Location = New System.Drawing.Point(290, 19)
-        Me.chi_edu_mid_school_mno3.Name = "chi_edu_mid_school_mno3"
-        Me.chi_edu_mid_school_mno3.Size = New System.Drawing.Size(100, 20)
-        Me.chi_edu_mid_school_mno3.TabIndex = 6
-        '
-        'chi_edu_ele_school_mno3
-        '
-        Me.chi_edu_ele_school_mno3.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Child_edu_tbl3BindingSource, "ele_school_mno", True))
-        Me.chi_edu_ele_school_mno3.DataSource = Me.Schoolmst22BindingSource
-        Me.chi_edu_ele_school_mno3.DisplayMember = "school_name"
-        Me.chi_edu_ele_school_mno3.FormattingEnabled = True
-        Me.chi_edu_ele_school_mno3.Location = New System.Drawing.Point(180, 19)
-        Me.chi_edu_ele_school_mno3.Name = "chi_edu_ele_school_mno3"
-        Me.chi_edu_ele_school_mno3.Size = New System.Drawing.Size(100, 20)
-        Me.chi_edu_ele_school_mno3.TabIndex = 7
-        '
-        'chi_edu_kind_school_mno3
-        '
-        Me.chi_edu_kind_school_mno3.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Child_edu_tbl3BindingSource, "kind_school_mno", True))
-        Me.chi_edu_kind_school_mno3.DataSource = Me.Schoolmst32BindingSource
-        Me.chi_edu_kind_school_mno3.DisplayMember = "school_name"
-        Me.chi_edu_kind_school_mno3.FormattingEnabled = True
-        Me.chi_edu_kind_school_mno3.Location = New System.Drawing.Point(70, 19)
-        Me.chi_edu_kind_school_mno3.Name = "chi_edu_kind_school_mno3"
-        Me.chi_edu_kind_school_mno3.Size = New System.Drawing.Size(100, 20)
-        Me.chi_edu_kind_school_mno3.TabIndex = 8
-        '
-        'chi_edu_school_type_label3
-        '
-        Me.chi_edu_school_type_label3.AutoSize = True
-        Me.chi_edu_school_type_label3.Location = New System.Drawing.Point(5, 24)
-        Me.chi_edu_school_type_label3.Name = "chi_edu_school_type_label3"
-        Me.chi_edu_school_type_label3.Size = New System.Drawing.Size(60, 12)
-        Me.chi_edu_school_type_label3.TabIndex = 9
-        Me.chi_edu_school_type_label3.Text = "学校種別"
-        '
-        'chi_edu_college_label3
-        '
-        Me.chi_edu_college_label3.AutoSize = True
-        Me.chi_edu_college_label3.Location = New System.Drawing.Point(510, 3)
-        Me.chi_edu_college_label3.Name = "chi_edu_college_label3"
-        Me.chi_edu_college_label3.Size = New System.Drawing.Size(100, 12)
-        Me.chi_edu_college_label3.TabIndex = 10
-        Me.chi_edu_college_label3.Text = "大学"
-        '
-        'chi_edu_high_school_label3
-        '
-        Me.chi_edu_high_school_label3.AutoSize = True
-        Me.chi_edu_high_school_label3.Location = New System.Drawing.Point(400, 3)
-        Me.chi_edu_high_school_label3.Name = "chi_edu_high_school_label3"
-        Me.chi_edu_high_school_label3.Size = New System.Drawing.Size(100, 12)
-        Me.chi_edu_high_school_label3.TabIndex = 11
-        Me.chi_edu_high_school_label3.Text = "高校"
-        '
-        'chi_edu_mid_school_label3
-        '
-        Me.chi_edu_mid_school_label3.AutoSize = True
-        Me.chi_edu_mid_school_label3.Location = New System.Drawing.Point(290, 3)
-        Me.chi_edu_mid_school_label3.Name = "chi_edu_mid_school_label3"
-        Me.chi_edu_mid_school_label3.Size = New System.Drawing.Size(100, 12)
-        Me.chi_edu_mid_school_label3.TabIndex = 12
-        Me.chi_edu_mid_school_label3.Text = "中学校"
-        '
-        'chi_edu_ele_school_label3
-        '
-        Me.chi_edu_ele_school_label3.AutoSize = True
-        Me.chi_edu_ele_school_label3.Location = New System.Drawing.Point(180, 3)
-        Me.chi_edu_ele_school_label3.Name = "chi_edu_ele_school_label3"
-        Me.chi_edu_ele_school_label3.Size = New System.Drawing.Size(100, 12)
-        Me.chi_edu_ele_school_label3.TabIndex = 13
-        Me.chi_edu_ele_school_label3.Text = "小学校"
-        '
-        'chi_edu_kind_school_label3
-        '
-        Me.chi_edu_kind_school_label3.AutoSize = True
-        Me.chi_edu_kind_school_label3.Location = New System.Drawing.Point(70, 3)
-        Me.chi_edu_kind_school_label3.Name = "chi_edu_kind_school_label3"
-        Me.chi_edu_kind_school_label3.Size = New System.Drawing.Size(100, 12)
-        Me.chi_edu_kind_school_label3.TabIndex = 14
-        Me.chi_edu_kind_school_label3.Text = "幼稚園"
-        '
-        'chi_edu_all_val_panel3
-        '
-        Me.chi_edu_all_val_panel3.Controls.Add(Me.chi_edu_all_vals_label3)
-        Me.chi_edu_all_val_panel3.Controls.Add(Me.chi_edu_all_upval_label3)
-        Me.chi_edu_all_val_panel3.Location = New System.Drawing.Point(851, 74)
-        Me.chi_edu_all_val_panel3.Name = "chi_edu_all_val_panel3"
-        Me.chi_edu_all_val_panel3.Size = New System.Drawing.Size(91, 46)
-        Me.chi_edu_all_val_panel3.TabIndex = 11
-        '
-        'chi_edu_all_vals_label3
-        '
-        Me.chi_edu_all_vals_label3.AutoSize = True
-        Me.chi_edu_all_vals_label3.Location = New System.Drawing.Point(3, 3)
-        Me.chi_edu_all_vals_label3.Name = "chi_edu_all_vals_label3"
-        Me.chi_edu_all_vals_label3.Size = New System.Drawing.Size(60, 12)
-        Me.chi_edu_all_vals_label3.TabIndex = 0
-        Me.chi_edu_all_vals_label3.Text = "合計金額"
-        '
-        'chi_edu_all_upval_label3
-        '
-        Me.chi_edu_all_upval_label3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Child_edu_tbl3BindingSource, "upall_val", True))
-        Me.chi_edu_all_upval_label3.Location = New System.Drawing.Point(3, 30)
-        Me.chi_edu_all_upval_label3.Name = "chi_edu_all_upval_label3"
-        Me.chi_edu_all_upval_label3.Size = New System.Drawing.Size(80, 12)
-        Me.chi_edu_all_upval_label3.TabIndex = 1
-        '
         'chi_edu1
         '
         Me.chi_edu1.Controls.Add(Me.chi_edu_grade_label1)
@@ -3247,10 +2920,11 @@ Partial Class Form1
         Me.chi_edu1.Controls.Add(Me.chi_edu_school_val_panel1)
         Me.chi_edu1.Controls.Add(Me.chi_edu_school_type_panel1)
         Me.chi_edu1.Controls.Add(Me.chi_edu_all_val_panel1)
-        Me.chi_edu1.Location = New System.Drawing.Point(6, 166)
+        Me.chi_edu1.Dock = System.Windows.Forms.DockStyle.Top
+        Me.chi_edu1.Location = New System.Drawing.Point(6, 38)
         Me.chi_edu1.Name = "chi_edu1"
         Me.chi_edu1.Size = New System.Drawing.Size(951, 124)
-        Me.chi_edu1.TabIndex = 4
+        Me.chi_edu1.TabIndex = 3
         '
         'chi_edu_grade_label1
         '
@@ -3347,7 +3021,6 @@ Partial Class Form1
         Me.chi_edu_school_val_panel1.Controls.Add(Me.chi_edu_mid_school_val1)
         Me.chi_edu_school_val_panel1.Controls.Add(Me.chi_edu_ele_school_val1)
         Me.chi_edu_school_val_panel1.Controls.Add(Me.chi_edu_college_school_val1)
-        Me.chi_edu_school_val_panel1.Controls.Add(Me.chi_edu_all_val_label1)
         Me.chi_edu_school_val_panel1.Controls.Add(Me.chi_edu_high_school_val1)
         Me.chi_edu_school_val_panel1.Location = New System.Drawing.Point(3, 74)
         Me.chi_edu_school_val_panel1.Name = "chi_edu_school_val_panel1"
@@ -3494,21 +3167,13 @@ Partial Class Form1
         Me.chi_edu_college_school_val1.Size = New System.Drawing.Size(58, 19)
         Me.chi_edu_college_school_val1.TabIndex = 15
         '
-        'chi_edu_all_val_label1
-        '
-        Me.chi_edu_all_val_label1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Child_edu_tbl1BindingSource, "all_val", True))
-        Me.chi_edu_all_val_label1.Location = New System.Drawing.Point(3, 17)
-        Me.chi_edu_all_val_label1.Name = "chi_edu_all_val_label1"
-        Me.chi_edu_all_val_label1.Size = New System.Drawing.Size(80, 12)
-        Me.chi_edu_all_val_label1.TabIndex = 16
-        '
         'chi_edu_high_school_val1
         '
         Me.chi_edu_high_school_val1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Child_edu_tbl1BindingSource, "high_school_val", True))
         Me.chi_edu_high_school_val1.Location = New System.Drawing.Point(400, 19)
         Me.chi_edu_high_school_val1.Name = "chi_edu_high_school_val1"
         Me.chi_edu_high_school_val1.Size = New System.Drawing.Size(58, 19)
-        Me.chi_edu_high_school_val1.TabIndex = 17
+        Me.chi_edu_high_school_val1.TabIndex = 16
         '
         'chi_edu_school_type_panel1
         '
@@ -3542,6 +3207,7 @@ Partial Class Form1
         Me.chi_edu_area_mno1.Name = "chi_edu_area_mno1"
         Me.chi_edu_area_mno1.Size = New System.Drawing.Size(100, 20)
         Me.chi_edu_area_mno1.TabIndex = 0
+        Me.chi_edu_area_mno1.ValueMember = "area_name"
         '
         'chi_edu_area_label1
         '
@@ -3562,6 +3228,7 @@ Partial Class Form1
         Me.chi_edu_study_mno1.Name = "chi_edu_study_mno1"
         Me.chi_edu_study_mno1.Size = New System.Drawing.Size(100, 20)
         Me.chi_edu_study_mno1.TabIndex = 2
+        Me.chi_edu_study_mno1.ValueMember = "study_name"
         '
         'chi_edu_colleges_label1
         '
@@ -3582,6 +3249,7 @@ Partial Class Form1
         Me.chi_edu_college_mno1.Name = "chi_edu_college_mno1"
         Me.chi_edu_college_mno1.Size = New System.Drawing.Size(100, 20)
         Me.chi_edu_college_mno1.TabIndex = 4
+        Me.chi_edu_college_mno1.ValueMember = "collenge_name"
         '
         'chi_edu_high_school_mno1
         '
@@ -3593,6 +3261,7 @@ Partial Class Form1
         Me.chi_edu_high_school_mno1.Name = "chi_edu_high_school_mno1"
         Me.chi_edu_high_school_mno1.Size = New System.Drawing.Size(100, 20)
         Me.chi_edu_high_school_mno1.TabIndex = 5
+        Me.chi_edu_high_school_mno1.ValueMember = "school_name"
         '
         'chi_edu_mid_school_mno1
         '
@@ -3604,6 +3273,7 @@ Partial Class Form1
         Me.chi_edu_mid_school_mno1.Name = "chi_edu_mid_school_mno1"
         Me.chi_edu_mid_school_mno1.Size = New System.Drawing.Size(100, 20)
         Me.chi_edu_mid_school_mno1.TabIndex = 6
+        Me.chi_edu_mid_school_mno1.ValueMember = "school_name"
         '
         'chi_edu_ele_school_mno1
         '
@@ -3615,6 +3285,7 @@ Partial Class Form1
         Me.chi_edu_ele_school_mno1.Name = "chi_edu_ele_school_mno1"
         Me.chi_edu_ele_school_mno1.Size = New System.Drawing.Size(100, 20)
         Me.chi_edu_ele_school_mno1.TabIndex = 7
+        Me.chi_edu_ele_school_mno1.ValueMember = "school_name"
         '
         'chi_edu_kind_school_mno1
         '
@@ -3626,6 +3297,7 @@ Partial Class Form1
         Me.chi_edu_kind_school_mno1.Name = "chi_edu_kind_school_mno1"
         Me.chi_edu_kind_school_mno1.Size = New System.Drawing.Size(100, 20)
         Me.chi_edu_kind_school_mno1.TabIndex = 8
+        Me.chi_edu_kind_school_mno1.ValueMember = "school_name"
         '
         'chi_edu_school_type_label1
         '
@@ -3684,6 +3356,7 @@ Partial Class Form1
         'chi_edu_all_val_panel1
         '
         Me.chi_edu_all_val_panel1.Controls.Add(Me.chi_edu_all_vals_label1)
+        Me.chi_edu_all_val_panel1.Controls.Add(Me.chi_edu_all_val_label1)
         Me.chi_edu_all_val_panel1.Controls.Add(Me.chi_edu_all_upval_label1)
         Me.chi_edu_all_val_panel1.Location = New System.Drawing.Point(851, 74)
         Me.chi_edu_all_val_panel1.Name = "chi_edu_all_val_panel1"
@@ -3699,13 +3372,21 @@ Partial Class Form1
         Me.chi_edu_all_vals_label1.TabIndex = 0
         Me.chi_edu_all_vals_label1.Text = "合計金額"
         '
+        'chi_edu_all_val_label1
+        '
+        Me.chi_edu_all_val_label1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Child_edu_tbl1BindingSource, "all_val", True))
+        Me.chi_edu_all_val_label1.Location = New System.Drawing.Point(3, 17)
+        Me.chi_edu_all_val_label1.Name = "chi_edu_all_val_label1"
+        Me.chi_edu_all_val_label1.Size = New System.Drawing.Size(80, 12)
+        Me.chi_edu_all_val_label1.TabIndex = 1
+        '
         'chi_edu_all_upval_label1
         '
         Me.chi_edu_all_upval_label1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Child_edu_tbl1BindingSource, "upall_val", True))
         Me.chi_edu_all_upval_label1.Location = New System.Drawing.Point(3, 30)
         Me.chi_edu_all_upval_label1.Name = "chi_edu_all_upval_label1"
         Me.chi_edu_all_upval_label1.Size = New System.Drawing.Size(80, 12)
-        Me.chi_edu_all_upval_label1.TabIndex = 1
+        Me.chi_edu_all_upval_label1.TabIndex = 2
         '
         'chi_edu2
         '
@@ -3721,10 +3402,11 @@ Partial Class Form1
         Me.chi_edu2.Controls.Add(Me.chi_edu_school_type_panel2)
         Me.chi_edu2.Controls.Add(Me.chi_edu_school_val_panel2)
         Me.chi_edu2.Controls.Add(Me.chi_edu_all_val_panel2)
-        Me.chi_edu2.Location = New System.Drawing.Point(6, 294)
+        Me.chi_edu2.Dock = System.Windows.Forms.DockStyle.Top
+        Me.chi_edu2.Location = New System.Drawing.Point(6, 166)
         Me.chi_edu2.Name = "chi_edu2"
         Me.chi_edu2.Size = New System.Drawing.Size(951, 124)
-        Me.chi_edu2.TabIndex = 5
+        Me.chi_edu2.TabIndex = 4
         '
         'chi_edu_grade_label2
         '
@@ -3835,6 +3517,7 @@ Partial Class Form1
         Me.chi_edu_area_mno2.Name = "chi_edu_area_mno2"
         Me.chi_edu_area_mno2.Size = New System.Drawing.Size(100, 20)
         Me.chi_edu_area_mno2.TabIndex = 0
+        Me.chi_edu_area_mno2.ValueMember = "area_name"
         '
         'chi_edu_area_label2
         '
@@ -3855,6 +3538,7 @@ Partial Class Form1
         Me.chi_edu_study_mno2.Name = "chi_edu_study_mno2"
         Me.chi_edu_study_mno2.Size = New System.Drawing.Size(100, 20)
         Me.chi_edu_study_mno2.TabIndex = 2
+        Me.chi_edu_study_mno2.ValueMember = "study_name"
         '
         'chi_edu_colleges_label2
         '
@@ -3875,6 +3559,7 @@ Partial Class Form1
         Me.chi_edu_college_mno2.Name = "chi_edu_college_mno2"
         Me.chi_edu_college_mno2.Size = New System.Drawing.Size(100, 20)
         Me.chi_edu_college_mno2.TabIndex = 4
+        Me.chi_edu_college_mno2.ValueMember = "collenge_name"
         '
         'chi_edu_high_school_mno2
         '
@@ -3886,6 +3571,7 @@ Partial Class Form1
         Me.chi_edu_high_school_mno2.Name = "chi_edu_high_school_mno2"
         Me.chi_edu_high_school_mno2.Size = New System.Drawing.Size(100, 20)
         Me.chi_edu_high_school_mno2.TabIndex = 5
+        Me.chi_edu_high_school_mno2.ValueMember = "school_name"
         '
         'chi_edu_mid_school_mno2
         '
@@ -3897,6 +3583,7 @@ Partial Class Form1
         Me.chi_edu_mid_school_mno2.Name = "chi_edu_mid_school_mno2"
         Me.chi_edu_mid_school_mno2.Size = New System.Drawing.Size(100, 20)
         Me.chi_edu_mid_school_mno2.TabIndex = 6
+        Me.chi_edu_mid_school_mno2.ValueMember = "school_name"
         '
         'chi_edu_ele_school_mno2
         '
@@ -3908,6 +3595,7 @@ Partial Class Form1
         Me.chi_edu_ele_school_mno2.Name = "chi_edu_ele_school_mno2"
         Me.chi_edu_ele_school_mno2.Size = New System.Drawing.Size(100, 20)
         Me.chi_edu_ele_school_mno2.TabIndex = 7
+        Me.chi_edu_ele_school_mno2.ValueMember = "school_name"
         '
         'chi_edu_kind_school_mno2
         '
@@ -3919,6 +3607,7 @@ Partial Class Form1
         Me.chi_edu_kind_school_mno2.Name = "chi_edu_kind_school_mno2"
         Me.chi_edu_kind_school_mno2.Size = New System.Drawing.Size(100, 20)
         Me.chi_edu_kind_school_mno2.TabIndex = 8
+        Me.chi_edu_kind_school_mno2.ValueMember = "school_name"
         '
         'chi_edu_school_type_label2
         '
@@ -3992,7 +3681,6 @@ Partial Class Form1
         Me.chi_edu_school_val_panel2.Controls.Add(Me.chi_edu_college_val_label2)
         Me.chi_edu_school_val_panel2.Controls.Add(Me.chi_edu_high_val_det_btn2)
         Me.chi_edu_school_val_panel2.Controls.Add(Me.chi_edu_high_val_label2)
-        Me.chi_edu_school_val_panel2.Controls.Add(Me.chi_edu_all_val_label2)
         Me.chi_edu_school_val_panel2.Controls.Add(Me.chi_edu_mid_school_val2)
         Me.chi_edu_school_val_panel2.Controls.Add(Me.chi_edu_school_test_val_btn2)
         Me.chi_edu_school_val_panel2.Location = New System.Drawing.Point(3, 74)
@@ -4140,34 +3828,27 @@ Partial Class Form1
         Me.chi_edu_high_val_label2.TabIndex = 15
         Me.chi_edu_high_val_label2.Text = "高校"
         '
-        'chi_edu_all_val_label2
-        '
-        Me.chi_edu_all_val_label2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Child_edu_tbl2BindingSource, "all_val", True))
-        Me.chi_edu_all_val_label2.Location = New System.Drawing.Point(3, 17)
-        Me.chi_edu_all_val_label2.Name = "chi_edu_all_val_label2"
-        Me.chi_edu_all_val_label2.Size = New System.Drawing.Size(80, 12)
-        Me.chi_edu_all_val_label2.TabIndex = 16
-        '
         'chi_edu_mid_school_val2
         '
         Me.chi_edu_mid_school_val2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Child_edu_tbl2BindingSource, "mid_school_val", True))
         Me.chi_edu_mid_school_val2.Location = New System.Drawing.Point(290, 19)
         Me.chi_edu_mid_school_val2.Name = "chi_edu_mid_school_val2"
         Me.chi_edu_mid_school_val2.Size = New System.Drawing.Size(58, 19)
-        Me.chi_edu_mid_school_val2.TabIndex = 17
+        Me.chi_edu_mid_school_val2.TabIndex = 16
         '
         'chi_edu_school_test_val_btn2
         '
         Me.chi_edu_school_test_val_btn2.Location = New System.Drawing.Point(620, 17)
         Me.chi_edu_school_test_val_btn2.Name = "chi_edu_school_test_val_btn2"
         Me.chi_edu_school_test_val_btn2.Size = New System.Drawing.Size(100, 23)
-        Me.chi_edu_school_test_val_btn2.TabIndex = 18
+        Me.chi_edu_school_test_val_btn2.TabIndex = 17
         Me.chi_edu_school_test_val_btn2.Text = "教育費参考資料"
         Me.chi_edu_school_test_val_btn2.UseVisualStyleBackColor = True
         '
         'chi_edu_all_val_panel2
         '
         Me.chi_edu_all_val_panel2.Controls.Add(Me.chi_edu_all_vals_label2)
+        Me.chi_edu_all_val_panel2.Controls.Add(Me.chi_edu_all_val_label2)
         Me.chi_edu_all_val_panel2.Controls.Add(Me.chi_edu_all_upval_label2)
         Me.chi_edu_all_val_panel2.Location = New System.Drawing.Point(851, 74)
         Me.chi_edu_all_val_panel2.Name = "chi_edu_all_val_panel2"
@@ -4183,13 +3864,513 @@ Partial Class Form1
         Me.chi_edu_all_vals_label2.TabIndex = 0
         Me.chi_edu_all_vals_label2.Text = "合計金額"
         '
+        'chi_edu_all_val_label2
+        '
+        Me.chi_edu_all_val_label2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Child_edu_tbl2BindingSource, "all_val", True))
+        Me.chi_edu_all_val_label2.Location = New System.Drawing.Point(3, 17)
+        Me.chi_edu_all_val_label2.Name = "chi_edu_all_val_label2"
+        Me.chi_edu_all_val_label2.Size = New System.Drawing.Size(80, 12)
+        Me.chi_edu_all_val_label2.TabIndex = 1
+        '
         'chi_edu_all_upval_label2
         '
         Me.chi_edu_all_upval_label2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Child_edu_tbl2BindingSource, "upall_val", True))
         Me.chi_edu_all_upval_label2.Location = New System.Drawing.Point(3, 30)
         Me.chi_edu_all_upval_label2.Name = "chi_edu_all_upval_label2"
         Me.chi_edu_all_upval_label2.Size = New System.Drawing.Size(80, 12)
-        Me.chi_edu_all_upval_label2.TabIndex = 1
+        Me.chi_edu_all_upval_label2.TabIndex = 2
+        '
+        'chi_edu3
+        '
+        Me.chi_edu3.Controls.Add(Me.chi_edu_grade_label3)
+        Me.chi_edu3.Controls.Add(Me.chi_edu_year_label3)
+        Me.chi_edu3.Controls.Add(Me.chi_edu_year_text3)
+        Me.chi_edu3.Controls.Add(Me.chi_edu_status_label3)
+        Me.chi_edu3.Controls.Add(Me.chi_edu_status_combo3)
+        Me.chi_edu3.Controls.Add(Me.chi_edu_fs_age_label3)
+        Me.chi_edu3.Controls.Add(Me.chi_edu_age_label3)
+        Me.chi_edu3.Controls.Add(Me.chi_edu_fsno_label3)
+        Me.chi_edu3.Controls.Add(Me.chi_edu_fsno_text3)
+        Me.chi_edu3.Controls.Add(Me.chi_edu_school_val_panel3)
+        Me.chi_edu3.Controls.Add(Me.chi_edu_school_type_panel3)
+        Me.chi_edu3.Controls.Add(Me.chi_edu_all_val_panel3)
+        Me.chi_edu3.Dock = System.Windows.Forms.DockStyle.Top
+        Me.chi_edu3.Location = New System.Drawing.Point(6, 294)
+        Me.chi_edu3.Name = "chi_edu3"
+        Me.chi_edu3.Size = New System.Drawing.Size(951, 124)
+        Me.chi_edu3.TabIndex = 5
+        '
+        'chi_edu_grade_label3
+        '
+        Me.chi_edu_grade_label3.AutoSize = True
+        Me.chi_edu_grade_label3.Location = New System.Drawing.Point(413, 8)
+        Me.chi_edu_grade_label3.Name = "chi_edu_grade_label3"
+        Me.chi_edu_grade_label3.Size = New System.Drawing.Size(30, 12)
+        Me.chi_edu_grade_label3.TabIndex = 0
+        Me.chi_edu_grade_label3.Text = "年生"
+        '
+        'chi_edu_year_label3
+        '
+        Me.chi_edu_year_label3.AutoSize = True
+        Me.chi_edu_year_label3.Location = New System.Drawing.Point(351, 8)
+        Me.chi_edu_year_label3.Name = "chi_edu_year_label3"
+        Me.chi_edu_year_label3.Size = New System.Drawing.Size(30, 12)
+        Me.chi_edu_year_label3.TabIndex = 1
+        Me.chi_edu_year_label3.Text = "学年"
+        '
+        'chi_edu_year_text3
+        '
+        Me.chi_edu_year_text3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Child_edu_tbl3BindingSource, "sch_status_grade", True))
+        Me.chi_edu_year_text3.Location = New System.Drawing.Point(387, 8)
+        Me.chi_edu_year_text3.Name = "chi_edu_year_text3"
+        Me.chi_edu_year_text3.Size = New System.Drawing.Size(20, 12)
+        Me.chi_edu_year_text3.TabIndex = 2
+        '
+        'chi_edu_status_label3
+        '
+        Me.chi_edu_status_label3.AutoSize = True
+        Me.chi_edu_status_label3.Location = New System.Drawing.Point(229, 8)
+        Me.chi_edu_status_label3.Name = "chi_edu_status_label3"
+        Me.chi_edu_status_label3.Size = New System.Drawing.Size(50, 12)
+        Me.chi_edu_status_label3.TabIndex = 3
+        Me.chi_edu_status_label3.Text = "就学状況"
+        '
+        'chi_edu_status_combo3
+        '
+        Me.chi_edu_status_combo3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Child_edu_tbl3BindingSource, "sch_status_mno", True))
+        Me.chi_edu_status_combo3.Location = New System.Drawing.Point(285, 8)
+        Me.chi_edu_status_combo3.Name = "chi_edu_status_combo3"
+        Me.chi_edu_status_combo3.Size = New System.Drawing.Size(60, 12)
+        Me.chi_edu_status_combo3.TabIndex = 4
+        '
+        'chi_edu_fs_age_label3
+        '
+        Me.chi_edu_fs_age_label3.AutoSize = True
+        Me.chi_edu_fs_age_label3.Location = New System.Drawing.Point(183, 8)
+        Me.chi_edu_fs_age_label3.Name = "chi_edu_fs_age_label3"
+        Me.chi_edu_fs_age_label3.Size = New System.Drawing.Size(40, 12)
+        Me.chi_edu_fs_age_label3.TabIndex = 5
+        '
+        'chi_edu_age_label3
+        '
+        Me.chi_edu_age_label3.AutoSize = True
+        Me.chi_edu_age_label3.Location = New System.Drawing.Point(147, 8)
+        Me.chi_edu_age_label3.Name = "chi_edu_age_label3"
+        Me.chi_edu_age_label3.Size = New System.Drawing.Size(30, 12)
+        Me.chi_edu_age_label3.TabIndex = 6
+        Me.chi_edu_age_label3.Text = "年齢"
+        '
+        'chi_edu_fsno_label3
+        '
+        Me.chi_edu_fsno_label3.AutoSize = True
+        Me.chi_edu_fsno_label3.Location = New System.Drawing.Point(5, 8)
+        Me.chi_edu_fsno_label3.Name = "chi_edu_fsno_label3"
+        Me.chi_edu_fsno_label3.Size = New System.Drawing.Size(40, 12)
+        Me.chi_edu_fsno_label3.TabIndex = 7
+        Me.chi_edu_fsno_label3.Text = "お子様"
+        '
+        'chi_edu_fsno_text3
+        '
+        Me.chi_edu_fsno_text3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Child_edu_tbl3BindingSource, "child_edu_fs_no", True))
+        Me.chi_edu_fsno_text3.Location = New System.Drawing.Point(51, 8)
+        Me.chi_edu_fsno_text3.Name = "chi_edu_fsno_text3"
+        Me.chi_edu_fsno_text3.Size = New System.Drawing.Size(90, 12)
+        Me.chi_edu_fsno_text3.TabIndex = 8
+        '
+        'chi_edu_school_val_panel3
+        '
+        Me.chi_edu_school_val_panel3.Controls.Add(Me.chi_edu_kind_school_val3)
+        Me.chi_edu_school_val_panel3.Controls.Add(Me.chi_edu_colleges_val_label3)
+        Me.chi_edu_school_val_panel3.Controls.Add(Me.chi_edu_college_val_det_btn3)
+        Me.chi_edu_school_val_panel3.Controls.Add(Me.chi_edu_college_val_label3)
+        Me.chi_edu_school_val_panel3.Controls.Add(Me.chi_edu_high_val_det_btn3)
+        Me.chi_edu_school_val_panel3.Controls.Add(Me.chi_edu_high_val_label3)
+        Me.chi_edu_school_val_panel3.Controls.Add(Me.chi_edu_mid_val_det_btn3)
+        Me.chi_edu_school_val_panel3.Controls.Add(Me.chi_edu_mid_val_label3)
+        Me.chi_edu_school_val_panel3.Controls.Add(Me.chi_edu_ele_val_det_btn3)
+        Me.chi_edu_school_val_panel3.Controls.Add(Me.chi_edu_ele_val_label3)
+        Me.chi_edu_school_val_panel3.Controls.Add(Me.chi_edu_kind_val_det_btn3)
+        Me.chi_edu_school_val_panel3.Controls.Add(Me.chi_edu_kind_val_label3)
+        Me.chi_edu_school_val_panel3.Controls.Add(Me.chi_edu_school_val_label3)
+        Me.chi_edu_school_val_panel3.Controls.Add(Me.chi_edu_high_school_val3)
+        Me.chi_edu_school_val_panel3.Controls.Add(Me.chi_edu_college_school_val3)
+        Me.chi_edu_school_val_panel3.Controls.Add(Me.chi_edu_ele_school_val3)
+        Me.chi_edu_school_val_panel3.Controls.Add(Me.chi_edu_mid_school_val3)
+        Me.chi_edu_school_val_panel3.Controls.Add(Me.chi_edu_school_test_val_btn3)
+        Me.chi_edu_school_val_panel3.Location = New System.Drawing.Point(3, 74)
+        Me.chi_edu_school_val_panel3.Name = "chi_edu_school_val_panel3"
+        Me.chi_edu_school_val_panel3.Size = New System.Drawing.Size(845, 46)
+        Me.chi_edu_school_val_panel3.TabIndex = 9
+        '
+        'chi_edu_kind_school_val3
+        '
+        Me.chi_edu_kind_school_val3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Child_edu_tbl3BindingSource, "kind_school_val", True))
+        Me.chi_edu_kind_school_val3.Location = New System.Drawing.Point(70, 19)
+        Me.chi_edu_kind_school_val3.Name = "chi_edu_kind_school_val3"
+        Me.chi_edu_kind_school_val3.Size = New System.Drawing.Size(58, 19)
+        Me.chi_edu_kind_school_val3.TabIndex = 0
+        '
+        'chi_edu_colleges_val_label3
+        '
+        Me.chi_edu_colleges_val_label3.AutoSize = True
+        Me.chi_edu_colleges_val_label3.Location = New System.Drawing.Point(620, 3)
+        Me.chi_edu_colleges_val_label3.Name = "chi_edu_colleges_val_label3"
+        Me.chi_edu_colleges_val_label3.Size = New System.Drawing.Size(100, 12)
+        Me.chi_edu_colleges_val_label3.TabIndex = 1
+        Me.chi_edu_colleges_val_label3.Text = "大学等"
+        '
+        'chi_edu_college_val_det_btn3
+        '
+        Me.chi_edu_college_val_det_btn3.Location = New System.Drawing.Point(570, 18)
+        Me.chi_edu_college_val_det_btn3.Name = "chi_edu_college_val_det_btn3"
+        Me.chi_edu_college_val_det_btn3.Size = New System.Drawing.Size(40, 21)
+        Me.chi_edu_college_val_det_btn3.TabIndex = 2
+        Me.chi_edu_college_val_det_btn3.Text = "詳細"
+        Me.chi_edu_college_val_det_btn3.UseVisualStyleBackColor = True
+        '
+        'chi_edu_college_val_label3
+        '
+        Me.chi_edu_college_val_label3.AutoSize = True
+        Me.chi_edu_college_val_label3.Location = New System.Drawing.Point(510, 3)
+        Me.chi_edu_college_val_label3.Name = "chi_edu_college_val_label3"
+        Me.chi_edu_college_val_label3.Size = New System.Drawing.Size(100, 12)
+        Me.chi_edu_college_val_label3.TabIndex = 3
+        Me.chi_edu_college_val_label3.Text = "大学"
+        '
+        'chi_edu_high_val_det_btn3
+        '
+        Me.chi_edu_high_val_det_btn3.Location = New System.Drawing.Point(460, 18)
+        Me.chi_edu_high_val_det_btn3.Name = "chi_edu_high_val_det_btn3"
+        Me.chi_edu_high_val_det_btn3.Size = New System.Drawing.Size(40, 21)
+        Me.chi_edu_high_val_det_btn3.TabIndex = 4
+        Me.chi_edu_high_val_det_btn3.Text = "詳細"
+        Me.chi_edu_high_val_det_btn3.UseVisualStyleBackColor = True
+        '
+        'chi_edu_high_val_label3
+        '
+        Me.chi_edu_high_val_label3.AutoSize = True
+        Me.chi_edu_high_val_label3.Location = New System.Drawing.Point(400, 3)
+        Me.chi_edu_high_val_label3.Name = "chi_edu_high_val_label3"
+        Me.chi_edu_high_val_label3.Size = New System.Drawing.Size(100, 12)
+        Me.chi_edu_high_val_label3.TabIndex = 5
+        Me.chi_edu_high_val_label3.Text = "高校"
+        '
+        'chi_edu_mid_val_det_btn3
+        '
+        Me.chi_edu_mid_val_det_btn3.Location = New System.Drawing.Point(350, 18)
+        Me.chi_edu_mid_val_det_btn3.Name = "chi_edu_mid_val_det_btn3"
+        Me.chi_edu_mid_val_det_btn3.Size = New System.Drawing.Size(40, 21)
+        Me.chi_edu_mid_val_det_btn3.TabIndex = 6
+        Me.chi_edu_mid_val_det_btn3.Text = "詳細"
+        Me.chi_edu_mid_val_det_btn3.UseVisualStyleBackColor = True
+        '
+        'chi_edu_mid_val_label3
+        '
+        Me.chi_edu_mid_val_label3.AutoSize = True
+        Me.chi_edu_mid_val_label3.Location = New System.Drawing.Point(290, 3)
+        Me.chi_edu_mid_val_label3.Name = "chi_edu_mid_val_label3"
+        Me.chi_edu_mid_val_label3.Size = New System.Drawing.Size(100, 12)
+        Me.chi_edu_mid_val_label3.TabIndex = 7
+        Me.chi_edu_mid_val_label3.Text = "中学校"
+        '
+        'chi_edu_ele_val_det_btn3
+        '
+        Me.chi_edu_ele_val_det_btn3.Location = New System.Drawing.Point(240, 18)
+        Me.chi_edu_ele_val_det_btn3.Name = "chi_edu_ele_val_det_btn3"
+        Me.chi_edu_ele_val_det_btn3.Size = New System.Drawing.Size(40, 21)
+        Me.chi_edu_ele_val_det_btn3.TabIndex = 8
+        Me.chi_edu_ele_val_det_btn3.Text = "詳細"
+        Me.chi_edu_ele_val_det_btn3.UseVisualStyleBackColor = True
+        '
+        'chi_edu_ele_val_label3
+        '
+        Me.chi_edu_ele_val_label3.AutoSize = True
+        Me.chi_edu_ele_val_label3.Location = New System.Drawing.Point(180, 3)
+        Me.chi_edu_ele_val_label3.Name = "chi_edu_ele_val_label3"
+        Me.chi_edu_ele_val_label3.Size = New System.Drawing.Size(100, 12)
+        Me.chi_edu_ele_val_label3.TabIndex = 9
+        Me.chi_edu_ele_val_label3.Text = "小学校"
+        '
+        'chi_edu_kind_val_det_btn3
+        '
+        Me.chi_edu_kind_val_det_btn3.Location = New System.Drawing.Point(130, 18)
+        Me.chi_edu_kind_val_det_btn3.Name = "chi_edu_kind_val_det_btn3"
+        Me.chi_edu_kind_val_det_btn3.Size = New System.Drawing.Size(40, 21)
+        Me.chi_edu_kind_val_det_btn3.TabIndex = 10
+        Me.chi_edu_kind_val_det_btn3.Text = "詳細"
+        Me.chi_edu_kind_val_det_btn3.UseVisualStyleBackColor = True
+        '
+        'chi_edu_kind_val_label3
+        '
+        Me.chi_edu_kind_val_label3.AutoSize = True
+        Me.chi_edu_kind_val_label3.Location = New System.Drawing.Point(70, 3)
+        Me.chi_edu_kind_val_label3.Name = "chi_edu_kind_val_label3"
+        Me.chi_edu_kind_val_label3.Size = New System.Drawing.Size(100, 12)
+        Me.chi_edu_kind_val_label3.TabIndex = 11
+        Me.chi_edu_kind_val_label3.Text = "幼稚園"
+        '
+        'chi_edu_school_val_label3
+        '
+        Me.chi_edu_school_val_label3.AutoSize = True
+        Me.chi_edu_school_val_label3.Location = New System.Drawing.Point(5, 24)
+        Me.chi_edu_school_val_label3.Name = "chi_edu_school_val_label3"
+        Me.chi_edu_school_val_label3.Size = New System.Drawing.Size(60, 12)
+        Me.chi_edu_school_val_label3.TabIndex = 12
+        Me.chi_edu_school_val_label3.Text = "教育費"
+        '
+        'chi_edu_high_school_val3
+        '
+        Me.chi_edu_high_school_val3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Child_edu_tbl3BindingSource, "high_school_val", True))
+        Me.chi_edu_high_school_val3.Location = New System.Drawing.Point(400, 19)
+        Me.chi_edu_high_school_val3.Name = "chi_edu_high_school_val3"
+        Me.chi_edu_high_school_val3.Size = New System.Drawing.Size(58, 19)
+        Me.chi_edu_high_school_val3.TabIndex = 13
+        '
+        'chi_edu_college_school_val3
+        '
+        Me.chi_edu_college_school_val3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Child_edu_tbl3BindingSource, "univ_school_val", True))
+        Me.chi_edu_college_school_val3.Location = New System.Drawing.Point(510, 19)
+        Me.chi_edu_college_school_val3.Name = "chi_edu_college_school_val3"
+        Me.chi_edu_college_school_val3.Size = New System.Drawing.Size(58, 19)
+        Me.chi_edu_college_school_val3.TabIndex = 14
+        '
+        'chi_edu_ele_school_val3
+        '
+        Me.chi_edu_ele_school_val3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Child_edu_tbl3BindingSource, "ele_school_val", True))
+        Me.chi_edu_ele_school_val3.Location = New System.Drawing.Point(180, 19)
+        Me.chi_edu_ele_school_val3.Name = "chi_edu_ele_school_val3"
+        Me.chi_edu_ele_school_val3.Size = New System.Drawing.Size(58, 19)
+        Me.chi_edu_ele_school_val3.TabIndex = 15
+        '
+        'chi_edu_mid_school_val3
+        '
+        Me.chi_edu_mid_school_val3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Child_edu_tbl3BindingSource, "mid_school_val", True))
+        Me.chi_edu_mid_school_val3.Location = New System.Drawing.Point(290, 19)
+        Me.chi_edu_mid_school_val3.Name = "chi_edu_mid_school_val3"
+        Me.chi_edu_mid_school_val3.Size = New System.Drawing.Size(58, 19)
+        Me.chi_edu_mid_school_val3.TabIndex = 16
+        '
+        'chi_edu_school_test_val_btn3
+        '
+        Me.chi_edu_school_test_val_btn3.Location = New System.Drawing.Point(620, 17)
+        Me.chi_edu_school_test_val_btn3.Name = "chi_edu_school_test_val_btn3"
+        Me.chi_edu_school_test_val_btn3.Size = New System.Drawing.Size(100, 23)
+        Me.chi_edu_school_test_val_btn3.TabIndex = 17
+        Me.chi_edu_school_test_val_btn3.Text = "教育費参考資料"
+        Me.chi_edu_school_test_val_btn3.UseVisualStyleBackColor = True
+        '
+        'chi_edu_school_type_panel3
+        '
+        Me.chi_edu_school_type_panel3.Controls.Add(Me.chi_edu_area_mno3)
+        Me.chi_edu_school_type_panel3.Controls.Add(Me.chi_edu_area_label3)
+        Me.chi_edu_school_type_panel3.Controls.Add(Me.chi_edu_study_mno3)
+        Me.chi_edu_school_type_panel3.Controls.Add(Me.chi_edu_colleges_label3)
+        Me.chi_edu_school_type_panel3.Controls.Add(Me.chi_edu_college_mno3)
+        Me.chi_edu_school_type_panel3.Controls.Add(Me.chi_edu_high_school_mno3)
+        Me.chi_edu_school_type_panel3.Controls.Add(Me.chi_edu_mid_school_mno3)
+        Me.chi_edu_school_type_panel3.Controls.Add(Me.chi_edu_ele_school_mno3)
+        Me.chi_edu_school_type_panel3.Controls.Add(Me.chi_edu_kind_school_mno3)
+        Me.chi_edu_school_type_panel3.Controls.Add(Me.chi_edu_school_type_label3)
+        Me.chi_edu_school_type_panel3.Controls.Add(Me.chi_edu_college_label3)
+        Me.chi_edu_school_type_panel3.Controls.Add(Me.chi_edu_high_school_label3)
+        Me.chi_edu_school_type_panel3.Controls.Add(Me.chi_edu_mid_school_label3)
+        Me.chi_edu_school_type_panel3.Controls.Add(Me.chi_edu_ele_school_label3)
+        Me.chi_edu_school_type_panel3.Controls.Add(Me.chi_edu_kind_school_label3)
+        Me.chi_edu_school_type_panel3.Location = New System.Drawing.Point(3, 26)
+        Me.chi_edu_school_type_panel3.Name = "chi_edu_school_type_panel3"
+        Me.chi_edu_school_type_panel3.Size = New System.Drawing.Size(941, 46)
+        Me.chi_edu_school_type_panel3.TabIndex = 10
+        '
+        'chi_edu_area_mno3
+        '
+        Me.chi_edu_area_mno3.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Child_edu_tbl3BindingSource, "area_mno", True))
+        Me.chi_edu_area_mno3.DataSource = Me.Areamst2BindingSource
+        Me.chi_edu_area_mno3.DisplayMember = "area_name"
+        Me.chi_edu_area_mno3.FormattingEnabled = True
+        Me.chi_edu_area_mno3.Location = New System.Drawing.Point(730, 19)
+        Me.chi_edu_area_mno3.Name = "chi_edu_area_mno3"
+        Me.chi_edu_area_mno3.Size = New System.Drawing.Size(100, 20)
+        Me.chi_edu_area_mno3.TabIndex = 0
+        Me.chi_edu_area_mno3.ValueMember = "area_name"
+        '
+        'chi_edu_area_label3
+        '
+        Me.chi_edu_area_label3.AutoSize = True
+        Me.chi_edu_area_label3.Location = New System.Drawing.Point(730, 3)
+        Me.chi_edu_area_label3.Name = "chi_edu_area_label3"
+        Me.chi_edu_area_label3.Size = New System.Drawing.Size(100, 12)
+        Me.chi_edu_area_label3.TabIndex = 1
+        Me.chi_edu_area_label3.Text = "住まい"
+        '
+        'chi_edu_study_mno3
+        '
+        Me.chi_edu_study_mno3.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Child_edu_tbl3BindingSource, "study_mno", True))
+        Me.chi_edu_study_mno3.DataSource = Me.Studymst2BindingSource
+        Me.chi_edu_study_mno3.DisplayMember = "study_name"
+        Me.chi_edu_study_mno3.FormattingEnabled = True
+        Me.chi_edu_study_mno3.Location = New System.Drawing.Point(620, 19)
+        Me.chi_edu_study_mno3.Name = "chi_edu_study_mno3"
+        Me.chi_edu_study_mno3.Size = New System.Drawing.Size(100, 20)
+        Me.chi_edu_study_mno3.TabIndex = 2
+        Me.chi_edu_study_mno3.ValueMember = "study_name"
+        '
+        'chi_edu_colleges_label3
+        '
+        Me.chi_edu_colleges_label3.AutoSize = True
+        Me.chi_edu_colleges_label3.Location = New System.Drawing.Point(620, 3)
+        Me.chi_edu_colleges_label3.Name = "chi_edu_colleges_label3"
+        Me.chi_edu_colleges_label3.Size = New System.Drawing.Size(100, 12)
+        Me.chi_edu_colleges_label3.TabIndex = 3
+        Me.chi_edu_colleges_label3.Text = "学部"
+        '
+        'chi_edu_college_mno3
+        '
+        Me.chi_edu_college_mno3.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Child_edu_tbl3BindingSource, "collenge_mno", True))
+        Me.chi_edu_college_mno3.DataSource = Me.Collengemst2BindingSource
+        Me.chi_edu_college_mno3.DisplayMember = "collenge_name"
+        Me.chi_edu_college_mno3.FormattingEnabled = True
+        Me.chi_edu_college_mno3.Location = New System.Drawing.Point(510, 19)
+        Me.chi_edu_college_mno3.Name = "chi_edu_college_mno3"
+        Me.chi_edu_college_mno3.Size = New System.Drawing.Size(100, 20)
+        Me.chi_edu_college_mno3.TabIndex = 4
+        Me.chi_edu_college_mno3.ValueMember = "collenge_name"
+        '
+        'chi_edu_high_school_mno3
+        '
+        Me.chi_edu_high_school_mno3.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Child_edu_tbl3BindingSource, "high_school_mno", True))
+        Me.chi_edu_high_school_mno3.DataSource = Me.Schoolmst2BindingSource1
+        Me.chi_edu_high_school_mno3.DisplayMember = "school_name"
+        Me.chi_edu_high_school_mno3.FormattingEnabled = True
+        Me.chi_edu_high_school_mno3.Location = New System.Drawing.Point(400, 19)
+        Me.chi_edu_high_school_mno3.Name = "chi_edu_high_school_mno3"
+        Me.chi_edu_high_school_mno3.Size = New System.Drawing.Size(100, 20)
+        Me.chi_edu_high_school_mno3.TabIndex = 5
+        Me.chi_edu_high_school_mno3.ValueMember = "school_name"
+        '
+        'chi_edu_mid_school_mno3
+        '
+        Me.chi_edu_mid_school_mno3.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Child_edu_tbl3BindingSource, "mid_school_mno", True))
+        Me.chi_edu_mid_school_mno3.DataSource = Me.Schoolmst12BindingSource
+        Me.chi_edu_mid_school_mno3.DisplayMember = "school_name"
+        Me.chi_edu_mid_school_mno3.FormattingEnabled = True
+        Me.chi_edu_mid_school_mno3.Location = New System.Drawing.Point(290, 19)
+        Me.chi_edu_mid_school_mno3.Name = "chi_edu_mid_school_mno3"
+        Me.chi_edu_mid_school_mno3.Size = New System.Drawing.Size(100, 20)
+        Me.chi_edu_mid_school_mno3.TabIndex = 6
+        Me.chi_edu_mid_school_mno3.ValueMember = "school_name"
+        '
+        'chi_edu_ele_school_mno3
+        '
+        Me.chi_edu_ele_school_mno3.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Child_edu_tbl3BindingSource, "ele_school_mno", True))
+        Me.chi_edu_ele_school_mno3.DataSource = Me.Schoolmst22BindingSource
+        Me.chi_edu_ele_school_mno3.DisplayMember = "school_name"
+        Me.chi_edu_ele_school_mno3.FormattingEnabled = True
+        Me.chi_edu_ele_school_mno3.Location = New System.Drawing.Point(180, 19)
+        Me.chi_edu_ele_school_mno3.Name = "chi_edu_ele_school_mno3"
+        Me.chi_edu_ele_school_mno3.Size = New System.Drawing.Size(100, 20)
+        Me.chi_edu_ele_school_mno3.TabIndex = 7
+        Me.chi_edu_ele_school_mno3.ValueMember = "school_name"
+        '
+        'chi_edu_kind_school_mno3
+        '
+        Me.chi_edu_kind_school_mno3.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Child_edu_tbl3BindingSource, "kind_school_mno", True))
+        Me.chi_edu_kind_school_mno3.DataSource = Me.Schoolmst32BindingSource
+        Me.chi_edu_kind_school_mno3.DisplayMember = "school_name"
+        Me.chi_edu_kind_school_mno3.FormattingEnabled = True
+        Me.chi_edu_kind_school_mno3.Location = New System.Drawing.Point(70, 19)
+        Me.chi_edu_kind_school_mno3.Name = "chi_edu_kind_school_mno3"
+        Me.chi_edu_kind_school_mno3.Size = New System.Drawing.Size(100, 20)
+        Me.chi_edu_kind_school_mno3.TabIndex = 8
+        Me.chi_edu_kind_school_mno3.ValueMember = "school_name"
+        '
+        'chi_edu_school_type_label3
+        '
+        Me.chi_edu_school_type_label3.AutoSize = True
+        Me.chi_edu_school_type_label3.Location = New System.Drawing.Point(5, 24)
+        Me.chi_edu_school_type_label3.Name = "chi_edu_school_type_label3"
+        Me.chi_edu_school_type_label3.Size = New System.Drawing.Size(60, 12)
+        Me.chi_edu_school_type_label3.TabIndex = 9
+        Me.chi_edu_school_type_label3.Text = "学校種別"
+        '
+        'chi_edu_college_label3
+        '
+        Me.chi_edu_college_label3.AutoSize = True
+        Me.chi_edu_college_label3.Location = New System.Drawing.Point(510, 3)
+        Me.chi_edu_college_label3.Name = "chi_edu_college_label3"
+        Me.chi_edu_college_label3.Size = New System.Drawing.Size(100, 12)
+        Me.chi_edu_college_label3.TabIndex = 10
+        Me.chi_edu_college_label3.Text = "大学"
+        '
+        'chi_edu_high_school_label3
+        '
+        Me.chi_edu_high_school_label3.AutoSize = True
+        Me.chi_edu_high_school_label3.Location = New System.Drawing.Point(400, 3)
+        Me.chi_edu_high_school_label3.Name = "chi_edu_high_school_label3"
+        Me.chi_edu_high_school_label3.Size = New System.Drawing.Size(100, 12)
+        Me.chi_edu_high_school_label3.TabIndex = 11
+        Me.chi_edu_high_school_label3.Text = "高校"
+        '
+        'chi_edu_mid_school_label3
+        '
+        Me.chi_edu_mid_school_label3.AutoSize = True
+        Me.chi_edu_mid_school_label3.Location = New System.Drawing.Point(290, 3)
+        Me.chi_edu_mid_school_label3.Name = "chi_edu_mid_school_label3"
+        Me.chi_edu_mid_school_label3.Size = New System.Drawing.Size(100, 12)
+        Me.chi_edu_mid_school_label3.TabIndex = 12
+        Me.chi_edu_mid_school_label3.Text = "中学校"
+        '
+        'chi_edu_ele_school_label3
+        '
+        Me.chi_edu_ele_school_label3.AutoSize = True
+        Me.chi_edu_ele_school_label3.Location = New System.Drawing.Point(180, 3)
+        Me.chi_edu_ele_school_label3.Name = "chi_edu_ele_school_label3"
+        Me.chi_edu_ele_school_label3.Size = New System.Drawing.Size(100, 12)
+        Me.chi_edu_ele_school_label3.TabIndex = 13
+        Me.chi_edu_ele_school_label3.Text = "小学校"
+        '
+        'chi_edu_kind_school_label3
+        '
+        Me.chi_edu_kind_school_label3.AutoSize = True
+        Me.chi_edu_kind_school_label3.Location = New System.Drawing.Point(70, 3)
+        Me.chi_edu_kind_school_label3.Name = "chi_edu_kind_school_label3"
+        Me.chi_edu_kind_school_label3.Size = New System.Drawing.Size(100, 12)
+        Me.chi_edu_kind_school_label3.TabIndex = 14
+        Me.chi_edu_kind_school_label3.Text = "幼稚園"
+        '
+        'chi_edu_all_val_panel3
+        '
+        Me.chi_edu_all_val_panel3.Controls.Add(Me.chi_edu_all_vals_label3)
+        Me.chi_edu_all_val_panel3.Controls.Add(Me.chi_edu_all_val_label3)
+        Me.chi_edu_all_val_panel3.Controls.Add(Me.chi_edu_all_upval_label3)
+        Me.chi_edu_all_val_panel3.Location = New System.Drawing.Point(851, 74)
+        Me.chi_edu_all_val_panel3.Name = "chi_edu_all_val_panel3"
+        Me.chi_edu_all_val_panel3.Size = New System.Drawing.Size(91, 46)
+        Me.chi_edu_all_val_panel3.TabIndex = 11
+        '
+        'chi_edu_all_vals_label3
+        '
+        Me.chi_edu_all_vals_label3.AutoSize = True
+        Me.chi_edu_all_vals_label3.Location = New System.Drawing.Point(3, 3)
+        Me.chi_edu_all_vals_label3.Name = "chi_edu_all_vals_label3"
+        Me.chi_edu_all_vals_label3.Size = New System.Drawing.Size(60, 12)
+        Me.chi_edu_all_vals_label3.TabIndex = 0
+        Me.chi_edu_all_vals_label3.Text = "合計金額"
+        '
+        'chi_edu_all_val_label3
+        '
+        Me.chi_edu_all_val_label3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Child_edu_tbl3BindingSource, "all_val", True))
+        Me.chi_edu_all_val_label3.Location = New System.Drawing.Point(3, 17)
+        Me.chi_edu_all_val_label3.Name = "chi_edu_all_val_label3"
+        Me.chi_edu_all_val_label3.Size = New System.Drawing.Size(80, 12)
+        Me.chi_edu_all_val_label3.TabIndex = 1
+        '
+        'chi_edu_all_upval_label3
+        '
+        Me.chi_edu_all_upval_label3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Child_edu_tbl3BindingSource, "upall_val", True))
+        Me.chi_edu_all_upval_label3.Location = New System.Drawing.Point(3, 30)
+        Me.chi_edu_all_upval_label3.Name = "chi_edu_all_upval_label3"
+        Me.chi_edu_all_upval_label3.Size = New System.Drawing.Size(80, 12)
+        Me.chi_edu_all_upval_label3.TabIndex = 2
         '
         'chi_edu4
         '
@@ -4205,6 +4386,7 @@ Partial Class Form1
         Me.chi_edu4.Controls.Add(Me.chi_edu_school_val_panel4)
         Me.chi_edu4.Controls.Add(Me.chi_edu_school_type_panel4)
         Me.chi_edu4.Controls.Add(Me.chi_edu_all_val_panel4)
+        Me.chi_edu4.Dock = System.Windows.Forms.DockStyle.Top
         Me.chi_edu4.Location = New System.Drawing.Point(6, 422)
         Me.chi_edu4.Name = "chi_edu4"
         Me.chi_edu4.Size = New System.Drawing.Size(951, 124)
@@ -4305,7 +4487,6 @@ Partial Class Form1
         Me.chi_edu_school_val_panel4.Controls.Add(Me.chi_edu_kind_val_label4)
         Me.chi_edu_school_val_panel4.Controls.Add(Me.chi_edu_school_val_label4)
         Me.chi_edu_school_val_panel4.Controls.Add(Me.chi_edu_ele_school_val4)
-        Me.chi_edu_school_val_panel4.Controls.Add(Me.chi_edu_all_val_label4)
         Me.chi_edu_school_val_panel4.Controls.Add(Me.chi_edu_mid_school_val4)
         Me.chi_edu_school_val_panel4.Controls.Add(Me.chi_edu_school_test_val_btn4)
         Me.chi_edu_school_val_panel4.Location = New System.Drawing.Point(3, 74)
@@ -4453,28 +4634,20 @@ Partial Class Form1
         Me.chi_edu_ele_school_val4.Size = New System.Drawing.Size(58, 19)
         Me.chi_edu_ele_school_val4.TabIndex = 15
         '
-        'chi_edu_all_val_label4
-        '
-        Me.chi_edu_all_val_label4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Child_edu_tbl4BindingSource, "all_val", True))
-        Me.chi_edu_all_val_label4.Location = New System.Drawing.Point(3, 17)
-        Me.chi_edu_all_val_label4.Name = "chi_edu_all_val_label4"
-        Me.chi_edu_all_val_label4.Size = New System.Drawing.Size(80, 12)
-        Me.chi_edu_all_val_label4.TabIndex = 16
-        '
         'chi_edu_mid_school_val4
         '
         Me.chi_edu_mid_school_val4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Child_edu_tbl4BindingSource, "mid_school_val", True))
         Me.chi_edu_mid_school_val4.Location = New System.Drawing.Point(290, 19)
         Me.chi_edu_mid_school_val4.Name = "chi_edu_mid_school_val4"
         Me.chi_edu_mid_school_val4.Size = New System.Drawing.Size(58, 19)
-        Me.chi_edu_mid_school_val4.TabIndex = 17
+        Me.chi_edu_mid_school_val4.TabIndex = 16
         '
         'chi_edu_school_test_val_btn4
         '
         Me.chi_edu_school_test_val_btn4.Location = New System.Drawing.Point(620, 17)
         Me.chi_edu_school_test_val_btn4.Name = "chi_edu_school_test_val_btn4"
         Me.chi_edu_school_test_val_btn4.Size = New System.Drawing.Size(100, 23)
-        Me.chi_edu_school_test_val_btn4.TabIndex = 18
+        Me.chi_edu_school_test_val_btn4.TabIndex = 17
         Me.chi_edu_school_test_val_btn4.Text = "教育費参考資料"
         Me.chi_edu_school_test_val_btn4.UseVisualStyleBackColor = True
         '
@@ -4510,6 +4683,7 @@ Partial Class Form1
         Me.chi_edu_area_mno4.Name = "chi_edu_area_mno4"
         Me.chi_edu_area_mno4.Size = New System.Drawing.Size(100, 20)
         Me.chi_edu_area_mno4.TabIndex = 0
+        Me.chi_edu_area_mno4.ValueMember = "area_name"
         '
         'chi_edu_area_label4
         '
@@ -4530,6 +4704,7 @@ Partial Class Form1
         Me.chi_edu_study_mno4.Name = "chi_edu_study_mno4"
         Me.chi_edu_study_mno4.Size = New System.Drawing.Size(100, 20)
         Me.chi_edu_study_mno4.TabIndex = 2
+        Me.chi_edu_study_mno4.ValueMember = "study_name"
         '
         'chi_edu_colleges_label4
         '
@@ -4550,6 +4725,7 @@ Partial Class Form1
         Me.chi_edu_college_mno4.Name = "chi_edu_college_mno4"
         Me.chi_edu_college_mno4.Size = New System.Drawing.Size(100, 20)
         Me.chi_edu_college_mno4.TabIndex = 4
+        Me.chi_edu_college_mno4.ValueMember = "collenge_name"
         '
         'chi_edu_high_school_mno4
         '
@@ -4561,6 +4737,7 @@ Partial Class Form1
         Me.chi_edu_high_school_mno4.Name = "chi_edu_high_school_mno4"
         Me.chi_edu_high_school_mno4.Size = New System.Drawing.Size(100, 20)
         Me.chi_edu_high_school_mno4.TabIndex = 5
+        Me.chi_edu_high_school_mno4.ValueMember = "school_name"
         '
         'chi_edu_mid_school_mno4
         '
@@ -4572,6 +4749,7 @@ Partial Class Form1
         Me.chi_edu_mid_school_mno4.Name = "chi_edu_mid_school_mno4"
         Me.chi_edu_mid_school_mno4.Size = New System.Drawing.Size(100, 20)
         Me.chi_edu_mid_school_mno4.TabIndex = 6
+        Me.chi_edu_mid_school_mno4.ValueMember = "school_name"
         '
         'chi_edu_ele_school_mno4
         '
@@ -4583,6 +4761,7 @@ Partial Class Form1
         Me.chi_edu_ele_school_mno4.Name = "chi_edu_ele_school_mno4"
         Me.chi_edu_ele_school_mno4.Size = New System.Drawing.Size(100, 20)
         Me.chi_edu_ele_school_mno4.TabIndex = 7
+        Me.chi_edu_ele_school_mno4.ValueMember = "school_name"
         '
         'chi_edu_kind_school_mno4
         '
@@ -4594,6 +4773,7 @@ Partial Class Form1
         Me.chi_edu_kind_school_mno4.Name = "chi_edu_kind_school_mno4"
         Me.chi_edu_kind_school_mno4.Size = New System.Drawing.Size(100, 20)
         Me.chi_edu_kind_school_mno4.TabIndex = 8
+        Me.chi_edu_kind_school_mno4.ValueMember = "school_name"
         '
         'chi_edu_school_type_label4
         '
@@ -4652,6 +4832,7 @@ Partial Class Form1
         'chi_edu_all_val_panel4
         '
         Me.chi_edu_all_val_panel4.Controls.Add(Me.chi_edu_all_vals_label4)
+        Me.chi_edu_all_val_panel4.Controls.Add(Me.chi_edu_all_val_label4)
         Me.chi_edu_all_val_panel4.Controls.Add(Me.chi_edu_all_upval_label4)
         Me.chi_edu_all_val_panel4.Location = New System.Drawing.Point(851, 74)
         Me.chi_edu_all_val_panel4.Name = "chi_edu_all_val_panel4"
@@ -4667,13 +4848,21 @@ Partial Class Form1
         Me.chi_edu_all_vals_label4.TabIndex = 0
         Me.chi_edu_all_vals_label4.Text = "合計金額"
         '
+        'chi_edu_all_val_label4
+        '
+        Me.chi_edu_all_val_label4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Child_edu_tbl4BindingSource, "all_val", True))
+        Me.chi_edu_all_val_label4.Location = New System.Drawing.Point(3, 17)
+        Me.chi_edu_all_val_label4.Name = "chi_edu_all_val_label4"
+        Me.chi_edu_all_val_label4.Size = New System.Drawing.Size(80, 12)
+        Me.chi_edu_all_val_label4.TabIndex = 1
+        '
         'chi_edu_all_upval_label4
         '
         Me.chi_edu_all_upval_label4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Child_edu_tbl4BindingSource, "upall_val", True))
         Me.chi_edu_all_upval_label4.Location = New System.Drawing.Point(3, 30)
         Me.chi_edu_all_upval_label4.Name = "chi_edu_all_upval_label4"
         Me.chi_edu_all_upval_label4.Size = New System.Drawing.Size(80, 12)
-        Me.chi_edu_all_upval_label4.TabIndex = 1
+        Me.chi_edu_all_upval_label4.TabIndex = 2
         '
         'chi_edu5
         '
@@ -4689,6 +4878,7 @@ Partial Class Form1
         Me.chi_edu5.Controls.Add(Me.chi_edu_school_val_panel5)
         Me.chi_edu5.Controls.Add(Me.chi_edu_school_type_panel5)
         Me.chi_edu5.Controls.Add(Me.chi_edu_all_val_panel5)
+        Me.chi_edu5.Dock = System.Windows.Forms.DockStyle.Top
         Me.chi_edu5.Location = New System.Drawing.Point(6, 550)
         Me.chi_edu5.Name = "chi_edu5"
         Me.chi_edu5.Size = New System.Drawing.Size(951, 124)
@@ -4789,7 +4979,6 @@ Partial Class Form1
         Me.chi_edu_school_val_panel5.Controls.Add(Me.chi_edu_kind_val_det_btn5)
         Me.chi_edu_school_val_panel5.Controls.Add(Me.chi_edu_kind_val_label5)
         Me.chi_edu_school_val_panel5.Controls.Add(Me.chi_edu_school_val_label5)
-        Me.chi_edu_school_val_panel5.Controls.Add(Me.chi_edu_all_val_label5)
         Me.chi_edu_school_val_panel5.Controls.Add(Me.chi_edu_ele_school_val5)
         Me.chi_edu_school_val_panel5.Controls.Add(Me.chi_edu_school_test_val_btn5)
         Me.chi_edu_school_val_panel5.Location = New System.Drawing.Point(3, 74)
@@ -4937,28 +5126,20 @@ Partial Class Form1
         Me.chi_edu_school_val_label5.TabIndex = 15
         Me.chi_edu_school_val_label5.Text = "教育費"
         '
-        'chi_edu_all_val_label5
-        '
-        Me.chi_edu_all_val_label5.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Child_edu_tbl5BindingSource, "all_val", True))
-        Me.chi_edu_all_val_label5.Location = New System.Drawing.Point(3, 17)
-        Me.chi_edu_all_val_label5.Name = "chi_edu_all_val_label5"
-        Me.chi_edu_all_val_label5.Size = New System.Drawing.Size(80, 12)
-        Me.chi_edu_all_val_label5.TabIndex = 16
-        '
         'chi_edu_ele_school_val5
         '
         Me.chi_edu_ele_school_val5.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Child_edu_tbl5BindingSource, "ele_school_val", True))
         Me.chi_edu_ele_school_val5.Location = New System.Drawing.Point(180, 19)
         Me.chi_edu_ele_school_val5.Name = "chi_edu_ele_school_val5"
         Me.chi_edu_ele_school_val5.Size = New System.Drawing.Size(58, 19)
-        Me.chi_edu_ele_school_val5.TabIndex = 17
+        Me.chi_edu_ele_school_val5.TabIndex = 16
         '
         'chi_edu_school_test_val_btn5
         '
         Me.chi_edu_school_test_val_btn5.Location = New System.Drawing.Point(620, 17)
         Me.chi_edu_school_test_val_btn5.Name = "chi_edu_school_test_val_btn5"
         Me.chi_edu_school_test_val_btn5.Size = New System.Drawing.Size(100, 23)
-        Me.chi_edu_school_test_val_btn5.TabIndex = 18
+        Me.chi_edu_school_test_val_btn5.TabIndex = 17
         Me.chi_edu_school_test_val_btn5.Text = "教育費参考資料"
         Me.chi_edu_school_test_val_btn5.UseVisualStyleBackColor = True
         '
@@ -4994,6 +5175,7 @@ Partial Class Form1
         Me.chi_edu_area_mno5.Name = "chi_edu_area_mno5"
         Me.chi_edu_area_mno5.Size = New System.Drawing.Size(100, 20)
         Me.chi_edu_area_mno5.TabIndex = 0
+        Me.chi_edu_area_mno5.ValueMember = "area_name"
         '
         'chi_edu_area_label5
         '
@@ -5014,6 +5196,7 @@ Partial Class Form1
         Me.chi_edu_study_mno5.Name = "chi_edu_study_mno5"
         Me.chi_edu_study_mno5.Size = New System.Drawing.Size(100, 20)
         Me.chi_edu_study_mno5.TabIndex = 2
+        Me.chi_edu_study_mno5.ValueMember = "study_name"
         '
         'chi_edu_colleges_label5
         '
@@ -5034,6 +5217,7 @@ Partial Class Form1
         Me.chi_edu_college_mno5.Name = "chi_edu_college_mno5"
         Me.chi_edu_college_mno5.Size = New System.Drawing.Size(100, 20)
         Me.chi_edu_college_mno5.TabIndex = 4
+        Me.chi_edu_college_mno5.ValueMember = "collenge_name"
         '
         'chi_edu_high_school_mno5
         '
@@ -5045,6 +5229,7 @@ Partial Class Form1
         Me.chi_edu_high_school_mno5.Name = "chi_edu_high_school_mno5"
         Me.chi_edu_high_school_mno5.Size = New System.Drawing.Size(100, 20)
         Me.chi_edu_high_school_mno5.TabIndex = 5
+        Me.chi_edu_high_school_mno5.ValueMember = "school_name"
         '
         'chi_edu_mid_school_mno5
         '
@@ -5056,6 +5241,7 @@ Partial Class Form1
         Me.chi_edu_mid_school_mno5.Name = "chi_edu_mid_school_mno5"
         Me.chi_edu_mid_school_mno5.Size = New System.Drawing.Size(100, 20)
         Me.chi_edu_mid_school_mno5.TabIndex = 6
+        Me.chi_edu_mid_school_mno5.ValueMember = "school_name"
         '
         'chi_edu_ele_school_mno5
         '
@@ -5067,6 +5253,7 @@ Partial Class Form1
         Me.chi_edu_ele_school_mno5.Name = "chi_edu_ele_school_mno5"
         Me.chi_edu_ele_school_mno5.Size = New System.Drawing.Size(100, 20)
         Me.chi_edu_ele_school_mno5.TabIndex = 7
+        Me.chi_edu_ele_school_mno5.ValueMember = "school_name"
         '
         'chi_edu_kind_school_mno5
         '
@@ -5078,6 +5265,7 @@ Partial Class Form1
         Me.chi_edu_kind_school_mno5.Name = "chi_edu_kind_school_mno5"
         Me.chi_edu_kind_school_mno5.Size = New System.Drawing.Size(100, 20)
         Me.chi_edu_kind_school_mno5.TabIndex = 8
+        Me.chi_edu_kind_school_mno5.ValueMember = "school_name"
         '
         'chi_edu_school_type_label5
         '
@@ -5136,6 +5324,7 @@ Partial Class Form1
         'chi_edu_all_val_panel5
         '
         Me.chi_edu_all_val_panel5.Controls.Add(Me.chi_edu_all_vals_label5)
+        Me.chi_edu_all_val_panel5.Controls.Add(Me.chi_edu_all_val_label5)
         Me.chi_edu_all_val_panel5.Controls.Add(Me.chi_edu_all_upval_label5)
         Me.chi_edu_all_val_panel5.Location = New System.Drawing.Point(851, 74)
         Me.chi_edu_all_val_panel5.Name = "chi_edu_all_val_panel5"
@@ -5151,13 +5340,21 @@ Partial Class Form1
         Me.chi_edu_all_vals_label5.TabIndex = 0
         Me.chi_edu_all_vals_label5.Text = "合計金額"
         '
+        'chi_edu_all_val_label5
+        '
+        Me.chi_edu_all_val_label5.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Child_edu_tbl5BindingSource, "all_val", True))
+        Me.chi_edu_all_val_label5.Location = New System.Drawing.Point(3, 17)
+        Me.chi_edu_all_val_label5.Name = "chi_edu_all_val_label5"
+        Me.chi_edu_all_val_label5.Size = New System.Drawing.Size(80, 12)
+        Me.chi_edu_all_val_label5.TabIndex = 1
+        '
         'chi_edu_all_upval_label5
         '
         Me.chi_edu_all_upval_label5.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Child_edu_tbl5BindingSource, "upall_val", True))
         Me.chi_edu_all_upval_label5.Location = New System.Drawing.Point(3, 30)
         Me.chi_edu_all_upval_label5.Name = "chi_edu_all_upval_label5"
         Me.chi_edu_all_upval_label5.Size = New System.Drawing.Size(80, 12)
-        Me.chi_edu_all_upval_label5.TabIndex = 1
+        Me.chi_edu_all_upval_label5.TabIndex = 2
         '
         'chi_edu6
         '
@@ -5173,6 +5370,7 @@ Partial Class Form1
         Me.chi_edu6.Controls.Add(Me.chi_edu_school_val_panel6)
         Me.chi_edu6.Controls.Add(Me.chi_edu_school_type_panel6)
         Me.chi_edu6.Controls.Add(Me.chi_edu_all_val_panel6)
+        Me.chi_edu6.Dock = System.Windows.Forms.DockStyle.Top
         Me.chi_edu6.Location = New System.Drawing.Point(6, 678)
         Me.chi_edu6.Name = "chi_edu6"
         Me.chi_edu6.Size = New System.Drawing.Size(951, 124)
@@ -5273,7 +5471,6 @@ Partial Class Form1
         Me.chi_edu_school_val_panel6.Controls.Add(Me.chi_edu_kind_val_det_btn6)
         Me.chi_edu_school_val_panel6.Controls.Add(Me.chi_edu_kind_val_label6)
         Me.chi_edu_school_val_panel6.Controls.Add(Me.chi_edu_school_val_label6)
-        Me.chi_edu_school_val_panel6.Controls.Add(Me.chi_edu_all_val_label6)
         Me.chi_edu_school_val_panel6.Controls.Add(Me.chi_edu_ele_school_val6)
         Me.chi_edu_school_val_panel6.Controls.Add(Me.chi_edu_school_test_val_btn6)
         Me.chi_edu_school_val_panel6.Location = New System.Drawing.Point(3, 74)
@@ -5421,28 +5618,20 @@ Partial Class Form1
         Me.chi_edu_school_val_label6.TabIndex = 15
         Me.chi_edu_school_val_label6.Text = "教育費"
         '
-        'chi_edu_all_val_label6
-        '
-        Me.chi_edu_all_val_label6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Child_edu_tbl6BindingSource, "all_val", True))
-        Me.chi_edu_all_val_label6.Location = New System.Drawing.Point(3, 17)
-        Me.chi_edu_all_val_label6.Name = "chi_edu_all_val_label6"
-        Me.chi_edu_all_val_label6.Size = New System.Drawing.Size(80, 12)
-        Me.chi_edu_all_val_label6.TabIndex = 16
-        '
         'chi_edu_ele_school_val6
         '
         Me.chi_edu_ele_school_val6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Child_edu_tbl6BindingSource, "ele_school_val", True))
         Me.chi_edu_ele_school_val6.Location = New System.Drawing.Point(180, 19)
         Me.chi_edu_ele_school_val6.Name = "chi_edu_ele_school_val6"
         Me.chi_edu_ele_school_val6.Size = New System.Drawing.Size(58, 19)
-        Me.chi_edu_ele_school_val6.TabIndex = 17
+        Me.chi_edu_ele_school_val6.TabIndex = 16
         '
         'chi_edu_school_test_val_btn6
         '
         Me.chi_edu_school_test_val_btn6.Location = New System.Drawing.Point(620, 17)
         Me.chi_edu_school_test_val_btn6.Name = "chi_edu_school_test_val_btn6"
         Me.chi_edu_school_test_val_btn6.Size = New System.Drawing.Size(100, 23)
-        Me.chi_edu_school_test_val_btn6.TabIndex = 18
+        Me.chi_edu_school_test_val_btn6.TabIndex = 17
         Me.chi_edu_school_test_val_btn6.Text = "教育費参考資料"
         Me.chi_edu_school_test_val_btn6.UseVisualStyleBackColor = True
         '
@@ -5478,6 +5667,7 @@ Partial Class Form1
         Me.chi_edu_area_mno6.Name = "chi_edu_area_mno6"
         Me.chi_edu_area_mno6.Size = New System.Drawing.Size(100, 20)
         Me.chi_edu_area_mno6.TabIndex = 0
+        Me.chi_edu_area_mno6.ValueMember = "area_name"
         '
         'chi_edu_area_label6
         '
@@ -5507,6 +5697,7 @@ Partial Class Form1
         Me.chi_edu_study_mno6.Name = "chi_edu_study_mno6"
         Me.chi_edu_study_mno6.Size = New System.Drawing.Size(100, 20)
         Me.chi_edu_study_mno6.TabIndex = 3
+        Me.chi_edu_study_mno6.ValueMember = "study_name"
         '
         'chi_edu_college_mno6
         '
@@ -5518,6 +5709,7 @@ Partial Class Form1
         Me.chi_edu_college_mno6.Name = "chi_edu_college_mno6"
         Me.chi_edu_college_mno6.Size = New System.Drawing.Size(100, 20)
         Me.chi_edu_college_mno6.TabIndex = 4
+        Me.chi_edu_college_mno6.ValueMember = "collenge_name"
         '
         'chi_edu_high_school_mno6
         '
@@ -5529,6 +5721,7 @@ Partial Class Form1
         Me.chi_edu_high_school_mno6.Name = "chi_edu_high_school_mno6"
         Me.chi_edu_high_school_mno6.Size = New System.Drawing.Size(100, 20)
         Me.chi_edu_high_school_mno6.TabIndex = 5
+        Me.chi_edu_high_school_mno6.ValueMember = "school_name"
         '
         'chi_edu_mid_school_mno6
         '
@@ -5540,6 +5733,7 @@ Partial Class Form1
         Me.chi_edu_mid_school_mno6.Name = "chi_edu_mid_school_mno6"
         Me.chi_edu_mid_school_mno6.Size = New System.Drawing.Size(100, 20)
         Me.chi_edu_mid_school_mno6.TabIndex = 6
+        Me.chi_edu_mid_school_mno6.ValueMember = "school_name"
         '
         'chi_edu_ele_school_mno6
         '
@@ -5551,6 +5745,7 @@ Partial Class Form1
         Me.chi_edu_ele_school_mno6.Name = "chi_edu_ele_school_mno6"
         Me.chi_edu_ele_school_mno6.Size = New System.Drawing.Size(100, 20)
         Me.chi_edu_ele_school_mno6.TabIndex = 7
+        Me.chi_edu_ele_school_mno6.ValueMember = "school_name"
         '
         'chi_edu_kind_school_mno6
         '
@@ -5562,6 +5757,7 @@ Partial Class Form1
         Me.chi_edu_kind_school_mno6.Name = "chi_edu_kind_school_mno6"
         Me.chi_edu_kind_school_mno6.Size = New System.Drawing.Size(100, 20)
         Me.chi_edu_kind_school_mno6.TabIndex = 8
+        Me.chi_edu_kind_school_mno6.ValueMember = "school_name"
         '
         'chi_edu_school_type_label6
         '
@@ -5620,6 +5816,7 @@ Partial Class Form1
         'chi_edu_all_val_panel6
         '
         Me.chi_edu_all_val_panel6.Controls.Add(Me.chi_edu_all_vals_label6)
+        Me.chi_edu_all_val_panel6.Controls.Add(Me.chi_edu_all_val_label6)
         Me.chi_edu_all_val_panel6.Controls.Add(Me.chi_edu_all_upval_label6)
         Me.chi_edu_all_val_panel6.Location = New System.Drawing.Point(851, 74)
         Me.chi_edu_all_val_panel6.Name = "chi_edu_all_val_panel6"
@@ -5635,13 +5832,21 @@ Partial Class Form1
         Me.chi_edu_all_vals_label6.TabIndex = 0
         Me.chi_edu_all_vals_label6.Text = "合計金額"
         '
+        'chi_edu_all_val_label6
+        '
+        Me.chi_edu_all_val_label6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Child_edu_tbl6BindingSource, "all_val", True))
+        Me.chi_edu_all_val_label6.Location = New System.Drawing.Point(3, 17)
+        Me.chi_edu_all_val_label6.Name = "chi_edu_all_val_label6"
+        Me.chi_edu_all_val_label6.Size = New System.Drawing.Size(80, 12)
+        Me.chi_edu_all_val_label6.TabIndex = 1
+        '
         'chi_edu_all_upval_label6
         '
         Me.chi_edu_all_upval_label6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Child_edu_tbl6BindingSource, "upall_val", True))
         Me.chi_edu_all_upval_label6.Location = New System.Drawing.Point(3, 30)
         Me.chi_edu_all_upval_label6.Name = "chi_edu_all_upval_label6"
         Me.chi_edu_all_upval_label6.Size = New System.Drawing.Size(80, 12)
-        Me.chi_edu_all_upval_label6.TabIndex = 1
+        Me.chi_edu_all_upval_label6.TabIndex = 2
         '
         'chi_edu7
         '
@@ -5657,6 +5862,7 @@ Partial Class Form1
         Me.chi_edu7.Controls.Add(Me.chi_edu_school_val_panel7)
         Me.chi_edu7.Controls.Add(Me.chi_edu_school_type_panel7)
         Me.chi_edu7.Controls.Add(Me.chi_edu_all_val_panel7)
+        Me.chi_edu7.Dock = System.Windows.Forms.DockStyle.Top
         Me.chi_edu7.Location = New System.Drawing.Point(6, 806)
         Me.chi_edu7.Name = "chi_edu7"
         Me.chi_edu7.Size = New System.Drawing.Size(951, 124)
@@ -5757,7 +5963,6 @@ Partial Class Form1
         Me.chi_edu_school_val_panel7.Controls.Add(Me.chi_edu_kind_val_det_btn7)
         Me.chi_edu_school_val_panel7.Controls.Add(Me.chi_edu_kind_val_label7)
         Me.chi_edu_school_val_panel7.Controls.Add(Me.chi_edu_school_val_label7)
-        Me.chi_edu_school_val_panel7.Controls.Add(Me.chi_edu_all_val_label7)
         Me.chi_edu_school_val_panel7.Controls.Add(Me.chi_edu_ele_school_val7)
         Me.chi_edu_school_val_panel7.Controls.Add(Me.chi_edu_school_test_val_btn7)
         Me.chi_edu_school_val_panel7.Location = New System.Drawing.Point(3, 74)
@@ -5905,28 +6110,20 @@ Partial Class Form1
         Me.chi_edu_school_val_label7.TabIndex = 15
         Me.chi_edu_school_val_label7.Text = "教育費"
         '
-        'chi_edu_all_val_label7
-        '
-        Me.chi_edu_all_val_label7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Child_edu_tbl7BindingSource, "all_val", True))
-        Me.chi_edu_all_val_label7.Location = New System.Drawing.Point(3, 17)
-        Me.chi_edu_all_val_label7.Name = "chi_edu_all_val_label7"
-        Me.chi_edu_all_val_label7.Size = New System.Drawing.Size(80, 12)
-        Me.chi_edu_all_val_label7.TabIndex = 16
-        '
         'chi_edu_ele_school_val7
         '
         Me.chi_edu_ele_school_val7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Child_edu_tbl7BindingSource, "ele_school_val", True))
         Me.chi_edu_ele_school_val7.Location = New System.Drawing.Point(180, 19)
         Me.chi_edu_ele_school_val7.Name = "chi_edu_ele_school_val7"
         Me.chi_edu_ele_school_val7.Size = New System.Drawing.Size(58, 19)
-        Me.chi_edu_ele_school_val7.TabIndex = 17
+        Me.chi_edu_ele_school_val7.TabIndex = 16
         '
         'chi_edu_school_test_val_btn7
         '
         Me.chi_edu_school_test_val_btn7.Location = New System.Drawing.Point(620, 17)
         Me.chi_edu_school_test_val_btn7.Name = "chi_edu_school_test_val_btn7"
         Me.chi_edu_school_test_val_btn7.Size = New System.Drawing.Size(100, 23)
-        Me.chi_edu_school_test_val_btn7.TabIndex = 18
+        Me.chi_edu_school_test_val_btn7.TabIndex = 17
         Me.chi_edu_school_test_val_btn7.Text = "教育費参考資料"
         Me.chi_edu_school_test_val_btn7.UseVisualStyleBackColor = True
         '
@@ -5962,6 +6159,7 @@ Partial Class Form1
         Me.chi_edu_area_mno7.Name = "chi_edu_area_mno7"
         Me.chi_edu_area_mno7.Size = New System.Drawing.Size(100, 20)
         Me.chi_edu_area_mno7.TabIndex = 0
+        Me.chi_edu_area_mno7.ValueMember = "area_name"
         '
         'chi_edu_area_label7
         '
@@ -5982,6 +6180,7 @@ Partial Class Form1
         Me.chi_edu_study_mno7.Name = "chi_edu_study_mno7"
         Me.chi_edu_study_mno7.Size = New System.Drawing.Size(100, 20)
         Me.chi_edu_study_mno7.TabIndex = 2
+        Me.chi_edu_study_mno7.ValueMember = "study_name"
         '
         'chi_edu_colleges_label7
         '
@@ -6002,6 +6201,7 @@ Partial Class Form1
         Me.chi_edu_college_mno7.Name = "chi_edu_college_mno7"
         Me.chi_edu_college_mno7.Size = New System.Drawing.Size(100, 20)
         Me.chi_edu_college_mno7.TabIndex = 4
+        Me.chi_edu_college_mno7.ValueMember = "collenge_name"
         '
         'chi_edu_high_school_mno7
         '
@@ -6013,6 +6213,7 @@ Partial Class Form1
         Me.chi_edu_high_school_mno7.Name = "chi_edu_high_school_mno7"
         Me.chi_edu_high_school_mno7.Size = New System.Drawing.Size(100, 20)
         Me.chi_edu_high_school_mno7.TabIndex = 5
+        Me.chi_edu_high_school_mno7.ValueMember = "school_name"
         '
         'chi_edu_mid_school_mno7
         '
@@ -6024,6 +6225,7 @@ Partial Class Form1
         Me.chi_edu_mid_school_mno7.Name = "chi_edu_mid_school_mno7"
         Me.chi_edu_mid_school_mno7.Size = New System.Drawing.Size(100, 20)
         Me.chi_edu_mid_school_mno7.TabIndex = 6
+        Me.chi_edu_mid_school_mno7.ValueMember = "school_name"
         '
         'chi_edu_ele_school_mno7
         '
@@ -6035,6 +6237,7 @@ Partial Class Form1
         Me.chi_edu_ele_school_mno7.Name = "chi_edu_ele_school_mno7"
         Me.chi_edu_ele_school_mno7.Size = New System.Drawing.Size(100, 20)
         Me.chi_edu_ele_school_mno7.TabIndex = 7
+        Me.chi_edu_ele_school_mno7.ValueMember = "school_name"
         '
         'chi_edu_kind_school_mno7
         '
@@ -6046,6 +6249,7 @@ Partial Class Form1
         Me.chi_edu_kind_school_mno7.Name = "chi_edu_kind_school_mno7"
         Me.chi_edu_kind_school_mno7.Size = New System.Drawing.Size(100, 20)
         Me.chi_edu_kind_school_mno7.TabIndex = 8
+        Me.chi_edu_kind_school_mno7.ValueMember = "school_name"
         '
         'chi_edu_school_type_label7
         '
@@ -6104,6 +6308,7 @@ Partial Class Form1
         'chi_edu_all_val_panel7
         '
         Me.chi_edu_all_val_panel7.Controls.Add(Me.chi_edu_all_vals_label7)
+        Me.chi_edu_all_val_panel7.Controls.Add(Me.chi_edu_all_val_label7)
         Me.chi_edu_all_val_panel7.Controls.Add(Me.chi_edu_all_upval_label7)
         Me.chi_edu_all_val_panel7.Location = New System.Drawing.Point(851, 74)
         Me.chi_edu_all_val_panel7.Name = "chi_edu_all_val_panel7"
@@ -6119,13 +6324,21 @@ Partial Class Form1
         Me.chi_edu_all_vals_label7.TabIndex = 0
         Me.chi_edu_all_vals_label7.Text = "合計金額"
         '
+        'chi_edu_all_val_label7
+        '
+        Me.chi_edu_all_val_label7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Child_edu_tbl7BindingSource, "all_val", True))
+        Me.chi_edu_all_val_label7.Location = New System.Drawing.Point(3, 17)
+        Me.chi_edu_all_val_label7.Name = "chi_edu_all_val_label7"
+        Me.chi_edu_all_val_label7.Size = New System.Drawing.Size(80, 12)
+        Me.chi_edu_all_val_label7.TabIndex = 1
+        '
         'chi_edu_all_upval_label7
         '
         Me.chi_edu_all_upval_label7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Child_edu_tbl7BindingSource, "upall_val", True))
         Me.chi_edu_all_upval_label7.Location = New System.Drawing.Point(3, 30)
         Me.chi_edu_all_upval_label7.Name = "chi_edu_all_upval_label7"
         Me.chi_edu_all_upval_label7.Size = New System.Drawing.Size(80, 12)
-        Me.chi_edu_all_upval_label7.TabIndex = 1
+        Me.chi_edu_all_upval_label7.TabIndex = 2
         '
         'chi_edu8
         '
@@ -6141,6 +6354,7 @@ Partial Class Form1
         Me.chi_edu8.Controls.Add(Me.chi_edu_school_val_panel8)
         Me.chi_edu8.Controls.Add(Me.chi_edu_school_type_panel8)
         Me.chi_edu8.Controls.Add(Me.chi_edu_all_val_panel8)
+        Me.chi_edu8.Dock = System.Windows.Forms.DockStyle.Top
         Me.chi_edu8.Location = New System.Drawing.Point(6, 934)
         Me.chi_edu8.Name = "chi_edu8"
         Me.chi_edu8.Size = New System.Drawing.Size(951, 124)
@@ -6241,7 +6455,6 @@ Partial Class Form1
         Me.chi_edu_school_val_panel8.Controls.Add(Me.chi_edu_kind_val_det_btn8)
         Me.chi_edu_school_val_panel8.Controls.Add(Me.chi_edu_kind_val_label8)
         Me.chi_edu_school_val_panel8.Controls.Add(Me.chi_edu_school_val_label8)
-        Me.chi_edu_school_val_panel8.Controls.Add(Me.chi_edu_all_val_label8)
         Me.chi_edu_school_val_panel8.Controls.Add(Me.chi_edu_ele_school_val8)
         Me.chi_edu_school_val_panel8.Controls.Add(Me.chi_edu_school_test_val_btn8)
         Me.chi_edu_school_val_panel8.Location = New System.Drawing.Point(3, 74)
@@ -6389,28 +6602,20 @@ Partial Class Form1
         Me.chi_edu_school_val_label8.TabIndex = 15
         Me.chi_edu_school_val_label8.Text = "教育費"
         '
-        'chi_edu_all_val_label8
-        '
-        Me.chi_edu_all_val_label8.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Child_edu_tbl8BindingSource, "all_val", True))
-        Me.chi_edu_all_val_label8.Location = New System.Drawing.Point(3, 17)
-        Me.chi_edu_all_val_label8.Name = "chi_edu_all_val_label8"
-        Me.chi_edu_all_val_label8.Size = New System.Drawing.Size(80, 12)
-        Me.chi_edu_all_val_label8.TabIndex = 16
-        '
         'chi_edu_ele_school_val8
         '
         Me.chi_edu_ele_school_val8.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Child_edu_tbl8BindingSource, "ele_school_val", True))
         Me.chi_edu_ele_school_val8.Location = New System.Drawing.Point(180, 19)
         Me.chi_edu_ele_school_val8.Name = "chi_edu_ele_school_val8"
         Me.chi_edu_ele_school_val8.Size = New System.Drawing.Size(58, 19)
-        Me.chi_edu_ele_school_val8.TabIndex = 17
+        Me.chi_edu_ele_school_val8.TabIndex = 16
         '
         'chi_edu_school_test_val_btn8
         '
         Me.chi_edu_school_test_val_btn8.Location = New System.Drawing.Point(620, 17)
         Me.chi_edu_school_test_val_btn8.Name = "chi_edu_school_test_val_btn8"
         Me.chi_edu_school_test_val_btn8.Size = New System.Drawing.Size(100, 23)
-        Me.chi_edu_school_test_val_btn8.TabIndex = 18
+        Me.chi_edu_school_test_val_btn8.TabIndex = 17
         Me.chi_edu_school_test_val_btn8.Text = "教育費参考資料"
         Me.chi_edu_school_test_val_btn8.UseVisualStyleBackColor = True
         '
@@ -6446,6 +6651,7 @@ Partial Class Form1
         Me.chi_edu_area_mno8.Name = "chi_edu_area_mno8"
         Me.chi_edu_area_mno8.Size = New System.Drawing.Size(100, 20)
         Me.chi_edu_area_mno8.TabIndex = 0
+        Me.chi_edu_area_mno8.ValueMember = "area_name"
         '
         'chi_edu_area_label8
         '
@@ -6475,6 +6681,7 @@ Partial Class Form1
         Me.chi_edu_study_mno8.Name = "chi_edu_study_mno8"
         Me.chi_edu_study_mno8.Size = New System.Drawing.Size(100, 20)
         Me.chi_edu_study_mno8.TabIndex = 3
+        Me.chi_edu_study_mno8.ValueMember = "study_name"
         '
         'chi_edu_college_mno8
         '
@@ -6486,6 +6693,7 @@ Partial Class Form1
         Me.chi_edu_college_mno8.Name = "chi_edu_college_mno8"
         Me.chi_edu_college_mno8.Size = New System.Drawing.Size(100, 20)
         Me.chi_edu_college_mno8.TabIndex = 4
+        Me.chi_edu_college_mno8.ValueMember = "collenge_name"
         '
         'chi_edu_high_school_mno8
         '
@@ -6497,6 +6705,7 @@ Partial Class Form1
         Me.chi_edu_high_school_mno8.Name = "chi_edu_high_school_mno8"
         Me.chi_edu_high_school_mno8.Size = New System.Drawing.Size(100, 20)
         Me.chi_edu_high_school_mno8.TabIndex = 5
+        Me.chi_edu_high_school_mno8.ValueMember = "school_name"
         '
         'chi_edu_mid_school_mno8
         '
@@ -6508,6 +6717,7 @@ Partial Class Form1
         Me.chi_edu_mid_school_mno8.Name = "chi_edu_mid_school_mno8"
         Me.chi_edu_mid_school_mno8.Size = New System.Drawing.Size(100, 20)
         Me.chi_edu_mid_school_mno8.TabIndex = 6
+        Me.chi_edu_mid_school_mno8.ValueMember = "school_name"
         '
         'chi_edu_ele_school_mno8
         '
@@ -6519,6 +6729,7 @@ Partial Class Form1
         Me.chi_edu_ele_school_mno8.Name = "chi_edu_ele_school_mno8"
         Me.chi_edu_ele_school_mno8.Size = New System.Drawing.Size(100, 20)
         Me.chi_edu_ele_school_mno8.TabIndex = 7
+        Me.chi_edu_ele_school_mno8.ValueMember = "school_name"
         '
         'chi_edu_kind_school_mno8
         '
@@ -6530,6 +6741,7 @@ Partial Class Form1
         Me.chi_edu_kind_school_mno8.Name = "chi_edu_kind_school_mno8"
         Me.chi_edu_kind_school_mno8.Size = New System.Drawing.Size(100, 20)
         Me.chi_edu_kind_school_mno8.TabIndex = 8
+        Me.chi_edu_kind_school_mno8.ValueMember = "school_name"
         '
         'chi_edu_school_type_label8
         '
@@ -6588,6 +6800,7 @@ Partial Class Form1
         'chi_edu_all_val_panel8
         '
         Me.chi_edu_all_val_panel8.Controls.Add(Me.chi_edu_all_vals_label8)
+        Me.chi_edu_all_val_panel8.Controls.Add(Me.chi_edu_all_val_label8)
         Me.chi_edu_all_val_panel8.Controls.Add(Me.chi_edu_all_upval_label8)
         Me.chi_edu_all_val_panel8.Location = New System.Drawing.Point(851, 74)
         Me.chi_edu_all_val_panel8.Name = "chi_edu_all_val_panel8"
@@ -6603,19 +6816,28 @@ Partial Class Form1
         Me.chi_edu_all_vals_label8.TabIndex = 0
         Me.chi_edu_all_vals_label8.Text = "合計金額"
         '
+        'chi_edu_all_val_label8
+        '
+        Me.chi_edu_all_val_label8.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Child_edu_tbl8BindingSource, "all_val", True))
+        Me.chi_edu_all_val_label8.Location = New System.Drawing.Point(3, 17)
+        Me.chi_edu_all_val_label8.Name = "chi_edu_all_val_label8"
+        Me.chi_edu_all_val_label8.Size = New System.Drawing.Size(80, 12)
+        Me.chi_edu_all_val_label8.TabIndex = 1
+        '
         'chi_edu_all_upval_label8
         '
         Me.chi_edu_all_upval_label8.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Child_edu_tbl8BindingSource, "upall_val", True))
         Me.chi_edu_all_upval_label8.Location = New System.Drawing.Point(3, 30)
         Me.chi_edu_all_upval_label8.Name = "chi_edu_all_upval_label8"
         Me.chi_edu_all_upval_label8.Size = New System.Drawing.Size(80, 12)
-        Me.chi_edu_all_upval_label8.TabIndex = 1
+        Me.chi_edu_all_upval_label8.TabIndex = 2
         '
         'child_edu_all_panel
         '
         Me.child_edu_all_panel.Controls.Add(Me.child_edu_all_label)
         Me.child_edu_all_panel.Controls.Add(Me.child_edu_all_text)
         Me.child_edu_all_panel.Controls.Add(Me.child_edu_all_yen_label)
+        Me.child_edu_all_panel.Dock = System.Windows.Forms.DockStyle.Top
         Me.child_edu_all_panel.Location = New System.Drawing.Point(6, 1062)
         Me.child_edu_all_panel.Name = "child_edu_all_panel"
         Me.child_edu_all_panel.Size = New System.Drawing.Size(234, 29)
@@ -6651,6 +6873,7 @@ Partial Class Form1
         'child_mar_panel
         '
         Me.child_mar_panel.Controls.Add(Me.child_mar_group)
+        Me.child_mar_panel.Dock = System.Windows.Forms.DockStyle.Top
         Me.child_mar_panel.Location = New System.Drawing.Point(3, 1118)
         Me.child_mar_panel.Name = "child_mar_panel"
         Me.child_mar_panel.Size = New System.Drawing.Size(969, 221)
@@ -6699,7 +6922,7 @@ Partial Class Form1
         Me.childmar_fsno_colum.HeaderText = "お子様"
         Me.childmar_fsno_colum.Name = "childmar_fsno_colum"
         Me.childmar_fsno_colum.ValueMember = "fam_name"
-        Me.childmar_fsno_colum.Width = 60
+        Me.childmar_fsno_colum.Width = 90
         '
         'childmar_hopeaidage_colum
         '
@@ -6845,12 +7068,55 @@ Partial Class Form1
         '
         Me.future_income_datalist.AllowUserToResizeRows = False
         Me.future_income_datalist.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.future_income_datalist.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Column71, Me.Column72, Me.DataGridViewTextBoxColumn20, Me.FamilynoDataGridViewTextBoxColumn1, Me.FamipatnoDataGridViewTextBoxColumn1, Me.FutureincnoDataGridViewTextBoxColumn})
         Me.future_income_datalist.DataSource = Me.FutureinctblBindingSource
         Me.future_income_datalist.Location = New System.Drawing.Point(6, 18)
         Me.future_income_datalist.Name = "future_income_datalist"
         Me.future_income_datalist.RowTemplate.Height = 21
         Me.future_income_datalist.Size = New System.Drawing.Size(951, 130)
         Me.future_income_datalist.TabIndex = 0
+        '
+        'Column71
+        '
+        Me.Column71.DataPropertyName = "future_inc_name"
+        Me.Column71.HeaderText = "項目"
+        Me.Column71.Name = "Column71"
+        Me.Column71.Width = 180
+        '
+        'Column72
+        '
+        Me.Column72.DataPropertyName = "future_inc_val"
+        Me.Column72.HeaderText = "金額"
+        Me.Column72.Name = "Column72"
+        Me.Column72.Width = 60
+        '
+        'DataGridViewTextBoxColumn20
+        '
+        Me.DataGridViewTextBoxColumn20.DataPropertyName = "id"
+        Me.DataGridViewTextBoxColumn20.HeaderText = "id"
+        Me.DataGridViewTextBoxColumn20.Name = "DataGridViewTextBoxColumn20"
+        Me.DataGridViewTextBoxColumn20.Visible = False
+        '
+        'FamilynoDataGridViewTextBoxColumn1
+        '
+        Me.FamilynoDataGridViewTextBoxColumn1.DataPropertyName = "family_no"
+        Me.FamilynoDataGridViewTextBoxColumn1.HeaderText = "family_no"
+        Me.FamilynoDataGridViewTextBoxColumn1.Name = "FamilynoDataGridViewTextBoxColumn1"
+        Me.FamilynoDataGridViewTextBoxColumn1.Visible = False
+        '
+        'FamipatnoDataGridViewTextBoxColumn1
+        '
+        Me.FamipatnoDataGridViewTextBoxColumn1.DataPropertyName = "fami_pat_no"
+        Me.FamipatnoDataGridViewTextBoxColumn1.HeaderText = "fami_pat_no"
+        Me.FamipatnoDataGridViewTextBoxColumn1.Name = "FamipatnoDataGridViewTextBoxColumn1"
+        Me.FamipatnoDataGridViewTextBoxColumn1.Visible = False
+        '
+        'FutureincnoDataGridViewTextBoxColumn
+        '
+        Me.FutureincnoDataGridViewTextBoxColumn.DataPropertyName = "future_inc_no"
+        Me.FutureincnoDataGridViewTextBoxColumn.HeaderText = "future_inc_no"
+        Me.FutureincnoDataGridViewTextBoxColumn.Name = "FutureincnoDataGridViewTextBoxColumn"
+        Me.FutureincnoDataGridViewTextBoxColumn.Visible = False
         '
         'future_income_all_panel
         '
@@ -6901,12 +7167,55 @@ Partial Class Form1
         '
         Me.future_payment_datalist.AllowUserToResizeRows = False
         Me.future_payment_datalist.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.future_payment_datalist.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Column73, Me.Column74, Me.DataGridViewTextBoxColumn21, Me.FamilynoDataGridViewTextBoxColumn2, Me.FamipatnoDataGridViewTextBoxColumn2, Me.FuturepaynoDataGridViewTextBoxColumn})
         Me.future_payment_datalist.DataSource = Me.FuturepaytblBindingSource
         Me.future_payment_datalist.Location = New System.Drawing.Point(6, 18)
         Me.future_payment_datalist.Name = "future_payment_datalist"
         Me.future_payment_datalist.RowTemplate.Height = 21
         Me.future_payment_datalist.Size = New System.Drawing.Size(951, 130)
         Me.future_payment_datalist.TabIndex = 0
+        '
+        'Column73
+        '
+        Me.Column73.DataPropertyName = "future_pay_name"
+        Me.Column73.HeaderText = "項目"
+        Me.Column73.Name = "Column73"
+        Me.Column73.Width = 180
+        '
+        'Column74
+        '
+        Me.Column74.DataPropertyName = "future_pay_val"
+        Me.Column74.HeaderText = "金額"
+        Me.Column74.Name = "Column74"
+        Me.Column74.Width = 60
+        '
+        'DataGridViewTextBoxColumn21
+        '
+        Me.DataGridViewTextBoxColumn21.DataPropertyName = "id"
+        Me.DataGridViewTextBoxColumn21.HeaderText = "id"
+        Me.DataGridViewTextBoxColumn21.Name = "DataGridViewTextBoxColumn21"
+        Me.DataGridViewTextBoxColumn21.Visible = False
+        '
+        'FamilynoDataGridViewTextBoxColumn2
+        '
+        Me.FamilynoDataGridViewTextBoxColumn2.DataPropertyName = "family_no"
+        Me.FamilynoDataGridViewTextBoxColumn2.HeaderText = "family_no"
+        Me.FamilynoDataGridViewTextBoxColumn2.Name = "FamilynoDataGridViewTextBoxColumn2"
+        Me.FamilynoDataGridViewTextBoxColumn2.Visible = False
+        '
+        'FamipatnoDataGridViewTextBoxColumn2
+        '
+        Me.FamipatnoDataGridViewTextBoxColumn2.DataPropertyName = "fami_pat_no"
+        Me.FamipatnoDataGridViewTextBoxColumn2.HeaderText = "fami_pat_no"
+        Me.FamipatnoDataGridViewTextBoxColumn2.Name = "FamipatnoDataGridViewTextBoxColumn2"
+        Me.FamipatnoDataGridViewTextBoxColumn2.Visible = False
+        '
+        'FuturepaynoDataGridViewTextBoxColumn
+        '
+        Me.FuturepaynoDataGridViewTextBoxColumn.DataPropertyName = "future_pay_no"
+        Me.FuturepaynoDataGridViewTextBoxColumn.HeaderText = "future_pay_no"
+        Me.FuturepaynoDataGridViewTextBoxColumn.Name = "FuturepaynoDataGridViewTextBoxColumn"
+        Me.FuturepaynoDataGridViewTextBoxColumn.Visible = False
         '
         'future_payment_all_panel
         '
@@ -7144,7 +7453,7 @@ Partial Class Form1
         '
         Me.maineme_house_datalist.AllowUserToResizeRows = False
         Me.maineme_house_datalist.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.maineme_house_datalist.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.mainemehouse_rentchangemno_colum, Me.mainemehouse_rent_colum, Me.mainemehouse_housingcosts_colum, Me.mainemehouse_mortgageremrate_colum, Me.mainemehouse_realestateno_colum, Me.mainemehouse_hhitemmno_colum, Me.mainemehouse_scheyear_colum, Me.mainemehouse_scheloc_colum, Me.mainemehouse_buildtypemno1_colum, Me.mainemehouse_buildtypemno2_colum, Me.mainemehouse_scheval_colum, Me.mainemehouse_downpayment_colum, Me.mainemehouse_houserepmno_colum, Me.mainemehouse_payyear_colum, Me.mainemehouse_interestrate_colum, Me.mainemehouse_whoaid_colum, Me.mainemehouse_aidval_colum, Me.mainemehouse_propertytax_colum, Me.mainemehouse_parkingfees_colum, Me.mainemehouse_commonexpenses_colum, Me.mainemehouse_insurance_colum, Me.mainemehouse_allvalue_colum, Me.maineme_house_val, Me.maineme_house_all_val, Me.mainemehouse_family_no_colum, Me.mainemehouse_fami_pat_no_colum, Me.mainemehouse_emergency_pat_no_colum, Me.IdDataGridViewTextBoxColumn21, Me.HousenoDataGridViewTextBoxColumn1})
+        Me.maineme_house_datalist.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.mainemehouse_rentchangemno_colum, Me.mainemehouse_rent_colum, Me.mainemehouse_housingcosts_colum, Me.mainemehouse_mortgageremrate_colum, Me.mainemehouse_realestateno_colum, Me.mainemehouse_hhitemmno_colum, Me.mainemehouse_scheyear_colum, Me.mainemehouse_scheloc_colum, Me.mainemehouse_buildtypemno1_colum, Me.mainemehouse_buildtypemno2_colum, Me.mainemehouse_scheval_colum, Me.mainemehouse_downpayment_colum, Me.mainemehouse_houserepmno_colum, Me.mainemehouse_payyear_colum, Me.mainemehouse_interestrate_colum, Me.mainemehouse_whoaid_colum, Me.mainemehouse_aidval_colum, Me.mainemehouse_propertytax_colum, Me.mainemehouse_parkingfees_colum, Me.mainemehouse_commonexpenses_colum, Me.mainemehouse_insurance_colum, Me.mainemehouse_allvalue_colum, Me.maineme_house_val, Me.maineme_house_all_val, Me.mainemehouse_family_no_colum, Me.mainemehouse_fami_pat_no_colum, Me.mainemehouse_emergency_pat_no_colum, Me.IdDataGridViewTextBoxColumn21, Me.HousenoDataGridViewTextBoxColumn1, Me.HctypemnoDataGridViewTextBoxColumn1, Me.AllexpensesDataGridViewTextBoxColumn})
         Me.maineme_house_datalist.DataSource = Me.EmehousetblBindingSource
         Me.maineme_house_datalist.Location = New System.Drawing.Point(6, 48)
         Me.maineme_house_datalist.Name = "maineme_house_datalist"
@@ -7219,17 +7528,17 @@ Partial Class Form1
         Me.mainemehouse_buildtypemno1_colum.DataSource = Me.Buildtypemst1BindingSource
         Me.mainemehouse_buildtypemno1_colum.DataPropertyName = "build_type_mno1"
         Me.mainemehouse_buildtypemno1_colum.DisplayMember = "build_type_name1"
-        Me.mainemehouse_buildtypemno1_colum.HeaderText = "建物種類"
+        Me.mainemehouse_buildtypemno1_colum.HeaderText = "建物種類１"
         Me.mainemehouse_buildtypemno1_colum.Name = "mainemehouse_buildtypemno1_colum"
         Me.mainemehouse_buildtypemno1_colum.ValueMember = "build_type_name1"
-        Me.mainemehouse_buildtypemno1_colum.Width = 66
+        Me.mainemehouse_buildtypemno1_colum.Width = 78
         '
         'mainemehouse_buildtypemno2_colum
         '
         Me.mainemehouse_buildtypemno2_colum.DataSource = Me.Buildtypemst2BindingSource
         Me.mainemehouse_buildtypemno2_colum.DataPropertyName = "build_type_mno2"
         Me.mainemehouse_buildtypemno2_colum.DisplayMember = "build_type_name2"
-        Me.mainemehouse_buildtypemno2_colum.HeaderText = "新築・中古"
+        Me.mainemehouse_buildtypemno2_colum.HeaderText = "建物種類２"
         Me.mainemehouse_buildtypemno2_colum.Name = "mainemehouse_buildtypemno2_colum"
         Me.mainemehouse_buildtypemno2_colum.ValueMember = "build_type_name2"
         Me.mainemehouse_buildtypemno2_colum.Width = 78
@@ -7237,9 +7546,9 @@ Partial Class Form1
         'mainemehouse_scheval_colum
         '
         Me.mainemehouse_scheval_colum.DataPropertyName = "sche_val"
-        Me.mainemehouse_scheval_colum.HeaderText = "予定額"
+        Me.mainemehouse_scheval_colum.HeaderText = "予定価格"
         Me.mainemehouse_scheval_colum.Name = "mainemehouse_scheval_colum"
-        Me.mainemehouse_scheval_colum.Width = 60
+        Me.mainemehouse_scheval_colum.Width = 66
         '
         'mainemehouse_downpayment_colum
         '
@@ -7317,7 +7626,7 @@ Partial Class Form1
         'mainemehouse_allvalue_colum
         '
         Me.mainemehouse_allvalue_colum.DataPropertyName = "all_val"
-        Me.mainemehouse_allvalue_colum.HeaderText = "all_val"
+        Me.mainemehouse_allvalue_colum.HeaderText = "総額"
         Me.mainemehouse_allvalue_colum.Name = "mainemehouse_allvalue_colum"
         Me.mainemehouse_allvalue_colum.Width = 60
         '
@@ -7331,9 +7640,9 @@ Partial Class Form1
         'maineme_house_all_val
         '
         Me.maineme_house_all_val.DataPropertyName = "house_all_val"
-        Me.maineme_house_all_val.HeaderText = "合計"
+        Me.maineme_house_all_val.HeaderText = "住宅費合計"
         Me.maineme_house_all_val.Name = "maineme_house_all_val"
-        Me.maineme_house_all_val.Width = 60
+        Me.maineme_house_all_val.Width = 78
         '
         'mainemehouse_family_no_colum
         '
@@ -7369,6 +7678,20 @@ Partial Class Form1
         Me.HousenoDataGridViewTextBoxColumn1.HeaderText = "house_no"
         Me.HousenoDataGridViewTextBoxColumn1.Name = "HousenoDataGridViewTextBoxColumn1"
         Me.HousenoDataGridViewTextBoxColumn1.Visible = False
+        '
+        'HctypemnoDataGridViewTextBoxColumn1
+        '
+        Me.HctypemnoDataGridViewTextBoxColumn1.DataPropertyName = "hc_type_mno"
+        Me.HctypemnoDataGridViewTextBoxColumn1.HeaderText = "住居形態"
+        Me.HctypemnoDataGridViewTextBoxColumn1.Name = "HctypemnoDataGridViewTextBoxColumn1"
+        Me.HctypemnoDataGridViewTextBoxColumn1.Visible = False
+        '
+        'AllexpensesDataGridViewTextBoxColumn
+        '
+        Me.AllexpensesDataGridViewTextBoxColumn.DataPropertyName = "all_expenses"
+        Me.AllexpensesDataGridViewTextBoxColumn.HeaderText = "総額"
+        Me.AllexpensesDataGridViewTextBoxColumn.Name = "AllexpensesDataGridViewTextBoxColumn"
+        Me.AllexpensesDataGridViewTextBoxColumn.Visible = False
         '
         'maineme_house_all_panel
         '
@@ -7408,8 +7731,9 @@ Partial Class Form1
         'maineme_durable_goods_group
         '
         Me.maineme_durable_goods_group.Controls.Add(Me.maineme_durable_goods_chk)
-        Me.maineme_durable_goods_group.Controls.Add(Me.maineme_durable_goods_chg)
+        Me.maineme_durable_goods_group.Controls.Add(Me.maineme_durable_goods_chg_label)
         Me.maineme_durable_goods_group.Controls.Add(Me.maineme_durable_goods_chg_combo)
+        Me.maineme_durable_goods_group.Controls.Add(Me.maineme_durable_goods_chg)
         Me.maineme_durable_goods_group.Controls.Add(Me.maineme_durable_goods_datalist)
         Me.maineme_durable_goods_group.Controls.Add(Me.maineme_durable_goods_all_panel)
         Me.maineme_durable_goods_group.Location = New System.Drawing.Point(3, 3)
@@ -7430,13 +7754,14 @@ Partial Class Form1
         Me.maineme_durable_goods_chk.Text = "該当なし"
         Me.maineme_durable_goods_chk.UseVisualStyleBackColor = True
         '
-        'maineme_durable_goods_chg
+        'maineme_durable_goods_chg_label
         '
-        Me.maineme_durable_goods_chg.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.EmergencypattblBindingSource, "durable_goods_val", True))
-        Me.maineme_durable_goods_chg.Location = New System.Drawing.Point(77, 18)
-        Me.maineme_durable_goods_chg.Name = "maineme_durable_goods_chg"
-        Me.maineme_durable_goods_chg.Size = New System.Drawing.Size(90, 19)
-        Me.maineme_durable_goods_chg.TabIndex = 1
+        Me.maineme_durable_goods_chg_label.AutoSize = True
+        Me.maineme_durable_goods_chg_label.Location = New System.Drawing.Point(77, 22)
+        Me.maineme_durable_goods_chg_label.Name = "maineme_durable_goods_chg_label"
+        Me.maineme_durable_goods_chg_label.Size = New System.Drawing.Size(26, 12)
+        Me.maineme_durable_goods_chg_label.TabIndex = 1
+        Me.maineme_durable_goods_chg_label.Text = "変更"
         '
         'maineme_durable_goods_chg_combo
         '
@@ -7444,10 +7769,19 @@ Partial Class Form1
         Me.maineme_durable_goods_chg_combo.DataSource = Me.ChangemstBindingSource
         Me.maineme_durable_goods_chg_combo.DisplayMember = "change_name"
         Me.maineme_durable_goods_chg_combo.FormattingEnabled = True
-        Me.maineme_durable_goods_chg_combo.Location = New System.Drawing.Point(173, 18)
+        Me.maineme_durable_goods_chg_combo.Location = New System.Drawing.Point(105, 18)
         Me.maineme_durable_goods_chg_combo.Name = "maineme_durable_goods_chg_combo"
         Me.maineme_durable_goods_chg_combo.Size = New System.Drawing.Size(100, 20)
         Me.maineme_durable_goods_chg_combo.TabIndex = 2
+        Me.maineme_durable_goods_chg_combo.ValueMember = "change_name"
+        '
+        'maineme_durable_goods_chg
+        '
+        Me.maineme_durable_goods_chg.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.EmergencypattblBindingSource, "durable_goods_val", True))
+        Me.maineme_durable_goods_chg.Location = New System.Drawing.Point(211, 18)
+        Me.maineme_durable_goods_chg.Name = "maineme_durable_goods_chg"
+        Me.maineme_durable_goods_chg.Size = New System.Drawing.Size(90, 19)
+        Me.maineme_durable_goods_chg.TabIndex = 3
         '
         'maineme_durable_goods_datalist
         '
@@ -7459,49 +7793,49 @@ Partial Class Form1
         Me.maineme_durable_goods_datalist.Name = "maineme_durable_goods_datalist"
         Me.maineme_durable_goods_datalist.RowTemplate.Height = 21
         Me.maineme_durable_goods_datalist.Size = New System.Drawing.Size(957, 130)
-        Me.maineme_durable_goods_datalist.TabIndex = 3
+        Me.maineme_durable_goods_datalist.TabIndex = 4
         '
         'mainemedurablegoods_name_colum
         '
         Me.mainemedurablegoods_name_colum.DataPropertyName = "durable_goods_name"
-        Me.mainemedurablegoods_name_colum.HeaderText = "品目"
+        Me.mainemedurablegoods_name_colum.HeaderText = "項目"
         Me.mainemedurablegoods_name_colum.Name = "mainemedurablegoods_name_colum"
         Me.mainemedurablegoods_name_colum.Width = 60
         '
         'mainemedurablegoods_buyschetime_colum
         '
         Me.mainemedurablegoods_buyschetime_colum.DataPropertyName = "buy_sche_time"
-        Me.mainemedurablegoods_buyschetime_colum.HeaderText = "購入予定"
+        Me.mainemedurablegoods_buyschetime_colum.HeaderText = "購入予定年次"
         Me.mainemedurablegoods_buyschetime_colum.Name = "mainemedurablegoods_buyschetime_colum"
-        Me.mainemedurablegoods_buyschetime_colum.Width = 66
+        Me.mainemedurablegoods_buyschetime_colum.Width = 90
         '
         'mainemedurablegoods_buybudget_colum
         '
         Me.mainemedurablegoods_buybudget_colum.DataPropertyName = "buy_budget"
-        Me.mainemedurablegoods_buybudget_colum.HeaderText = "予算"
+        Me.mainemedurablegoods_buybudget_colum.HeaderText = "予算額"
         Me.mainemedurablegoods_buybudget_colum.Name = "mainemedurablegoods_buybudget_colum"
         Me.mainemedurablegoods_buybudget_colum.Width = 60
         '
         'mainemedurablegoods_constiming_colum
         '
         Me.mainemedurablegoods_constiming_colum.DataPropertyName = "cons_timing"
-        Me.mainemedurablegoods_constiming_colum.HeaderText = "買替周期"
+        Me.mainemedurablegoods_constiming_colum.HeaderText = "購入時期"
         Me.mainemedurablegoods_constiming_colum.Name = "mainemedurablegoods_constiming_colum"
         Me.mainemedurablegoods_constiming_colum.Width = 66
         '
         'mainemedurablegoods_consendage_colum
         '
         Me.mainemedurablegoods_consendage_colum.DataPropertyName = "cons_endage"
-        Me.mainemedurablegoods_consendage_colum.HeaderText = "終了年齢"
+        Me.mainemedurablegoods_consendage_colum.HeaderText = "継続終了年齢"
         Me.mainemedurablegoods_consendage_colum.Name = "mainemedurablegoods_consendage_colum"
-        Me.mainemedurablegoods_consendage_colum.Width = 66
+        Me.mainemedurablegoods_consendage_colum.Width = 90
         '
         'mainemedurablegoods_allvalue_colum
         '
         Me.mainemedurablegoods_allvalue_colum.DataPropertyName = "buy_val"
-        Me.mainemedurablegoods_allvalue_colum.HeaderText = "合計"
+        Me.mainemedurablegoods_allvalue_colum.HeaderText = "購入予算計"
         Me.mainemedurablegoods_allvalue_colum.Name = "mainemedurablegoods_allvalue_colum"
-        Me.mainemedurablegoods_allvalue_colum.Width = 60
+        Me.mainemedurablegoods_allvalue_colum.Width = 78
         '
         'IdDataGridViewTextBoxColumn31
         '
@@ -7545,7 +7879,7 @@ Partial Class Form1
         Me.maineme_durable_goods_all_panel.Location = New System.Drawing.Point(6, 176)
         Me.maineme_durable_goods_all_panel.Name = "maineme_durable_goods_all_panel"
         Me.maineme_durable_goods_all_panel.Size = New System.Drawing.Size(190, 29)
-        Me.maineme_durable_goods_all_panel.TabIndex = 4
+        Me.maineme_durable_goods_all_panel.TabIndex = 5
         '
         'maineme_durable_goods_all_label
         '
@@ -7583,8 +7917,9 @@ Partial Class Form1
         'maineme_leisure_group
         '
         Me.maineme_leisure_group.Controls.Add(Me.maineme_leisure_chk)
-        Me.maineme_leisure_group.Controls.Add(Me.maineme_leisure_chg)
+        Me.maineme_leisure_group.Controls.Add(Me.maineme_leisure_chg_label)
         Me.maineme_leisure_group.Controls.Add(Me.maineme_leisure_chg_combo)
+        Me.maineme_leisure_group.Controls.Add(Me.maineme_leisure_chg)
         Me.maineme_leisure_group.Controls.Add(Me.maineme_leisure_datalist)
         Me.maineme_leisure_group.Controls.Add(Me.maineme_leisure_all_panel)
         Me.maineme_leisure_group.Location = New System.Drawing.Point(3, 3)
@@ -7605,13 +7940,14 @@ Partial Class Form1
         Me.maineme_leisure_chk.Text = "該当なし"
         Me.maineme_leisure_chk.UseVisualStyleBackColor = True
         '
-        'maineme_leisure_chg
+        'maineme_leisure_chg_label
         '
-        Me.maineme_leisure_chg.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.EmergencypattblBindingSource, "leisure_val", True))
-        Me.maineme_leisure_chg.Location = New System.Drawing.Point(77, 18)
-        Me.maineme_leisure_chg.Name = "maineme_leisure_chg"
-        Me.maineme_leisure_chg.Size = New System.Drawing.Size(90, 19)
-        Me.maineme_leisure_chg.TabIndex = 1
+        Me.maineme_leisure_chg_label.AutoSize = True
+        Me.maineme_leisure_chg_label.Location = New System.Drawing.Point(77, 22)
+        Me.maineme_leisure_chg_label.Name = "maineme_leisure_chg_label"
+        Me.maineme_leisure_chg_label.Size = New System.Drawing.Size(26, 12)
+        Me.maineme_leisure_chg_label.TabIndex = 1
+        Me.maineme_leisure_chg_label.Text = "変更"
         '
         'maineme_leisure_chg_combo
         '
@@ -7619,10 +7955,19 @@ Partial Class Form1
         Me.maineme_leisure_chg_combo.DataSource = Me.Changemst1BindingSource
         Me.maineme_leisure_chg_combo.DisplayMember = "change_name"
         Me.maineme_leisure_chg_combo.FormattingEnabled = True
-        Me.maineme_leisure_chg_combo.Location = New System.Drawing.Point(173, 18)
+        Me.maineme_leisure_chg_combo.Location = New System.Drawing.Point(105, 18)
         Me.maineme_leisure_chg_combo.Name = "maineme_leisure_chg_combo"
         Me.maineme_leisure_chg_combo.Size = New System.Drawing.Size(100, 20)
         Me.maineme_leisure_chg_combo.TabIndex = 2
+        Me.maineme_leisure_chg_combo.ValueMember = "change_name"
+        '
+        'maineme_leisure_chg
+        '
+        Me.maineme_leisure_chg.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.EmergencypattblBindingSource, "leisure_val", True))
+        Me.maineme_leisure_chg.Location = New System.Drawing.Point(211, 18)
+        Me.maineme_leisure_chg.Name = "maineme_leisure_chg"
+        Me.maineme_leisure_chg.Size = New System.Drawing.Size(90, 19)
+        Me.maineme_leisure_chg.TabIndex = 3
         '
         'maineme_leisure_datalist
         '
@@ -7634,49 +7979,49 @@ Partial Class Form1
         Me.maineme_leisure_datalist.Name = "maineme_leisure_datalist"
         Me.maineme_leisure_datalist.RowTemplate.Height = 21
         Me.maineme_leisure_datalist.Size = New System.Drawing.Size(957, 130)
-        Me.maineme_leisure_datalist.TabIndex = 3
+        Me.maineme_leisure_datalist.TabIndex = 4
         '
         'mainemeleisure_name_colum
         '
         Me.mainemeleisure_name_colum.DataPropertyName = "leisure_name"
-        Me.mainemeleisure_name_colum.HeaderText = "項目"
+        Me.mainemeleisure_name_colum.HeaderText = "レジャー資金"
         Me.mainemeleisure_name_colum.Name = "mainemeleisure_name_colum"
-        Me.mainemeleisure_name_colum.Width = 60
+        Me.mainemeleisure_name_colum.Width = 90
         '
         'mainemeleisure_buyschetime_colum
         '
         Me.mainemeleisure_buyschetime_colum.DataPropertyName = "buy_sche_time"
-        Me.mainemeleisure_buyschetime_colum.HeaderText = "購入予定"
+        Me.mainemeleisure_buyschetime_colum.HeaderText = "購入予定年次"
         Me.mainemeleisure_buyschetime_colum.Name = "mainemeleisure_buyschetime_colum"
-        Me.mainemeleisure_buyschetime_colum.Width = 66
+        Me.mainemeleisure_buyschetime_colum.Width = 90
         '
         'mainemeleisure_buybudget_colum
         '
         Me.mainemeleisure_buybudget_colum.DataPropertyName = "buy_budget"
-        Me.mainemeleisure_buybudget_colum.HeaderText = "予算"
+        Me.mainemeleisure_buybudget_colum.HeaderText = "予算額"
         Me.mainemeleisure_buybudget_colum.Name = "mainemeleisure_buybudget_colum"
         Me.mainemeleisure_buybudget_colum.Width = 60
         '
         'mainemeleisure_constiming_colum
         '
         Me.mainemeleisure_constiming_colum.DataPropertyName = "cons_timing"
-        Me.mainemeleisure_constiming_colum.HeaderText = "買替周期"
+        Me.mainemeleisure_constiming_colum.HeaderText = "購入時期"
         Me.mainemeleisure_constiming_colum.Name = "mainemeleisure_constiming_colum"
         Me.mainemeleisure_constiming_colum.Width = 66
         '
         'mainemeleisure_consendage_colum
         '
         Me.mainemeleisure_consendage_colum.DataPropertyName = "cons_endage"
-        Me.mainemeleisure_consendage_colum.HeaderText = "終了年齢"
+        Me.mainemeleisure_consendage_colum.HeaderText = "継続終了年齢"
         Me.mainemeleisure_consendage_colum.Name = "mainemeleisure_consendage_colum"
-        Me.mainemeleisure_consendage_colum.Width = 66
+        Me.mainemeleisure_consendage_colum.Width = 90
         '
         'mainemeleisure_allvalue_colum
         '
         Me.mainemeleisure_allvalue_colum.DataPropertyName = "buy_val"
-        Me.mainemeleisure_allvalue_colum.HeaderText = "合計"
+        Me.mainemeleisure_allvalue_colum.HeaderText = "購入予算計"
         Me.mainemeleisure_allvalue_colum.Name = "mainemeleisure_allvalue_colum"
-        Me.mainemeleisure_allvalue_colum.Width = 60
+        Me.mainemeleisure_allvalue_colum.Width = 78
         '
         'IdDataGridViewTextBoxColumn26
         '
@@ -7720,7 +8065,7 @@ Partial Class Form1
         Me.maineme_leisure_all_panel.Location = New System.Drawing.Point(6, 176)
         Me.maineme_leisure_all_panel.Name = "maineme_leisure_all_panel"
         Me.maineme_leisure_all_panel.Size = New System.Drawing.Size(202, 29)
-        Me.maineme_leisure_all_panel.TabIndex = 4
+        Me.maineme_leisure_all_panel.TabIndex = 5
         '
         'maineme_leisure_all_label
         '
@@ -7758,8 +8103,9 @@ Partial Class Form1
         'maineme_second_life_group
         '
         Me.maineme_second_life_group.Controls.Add(Me.maineme_second_life_chk)
-        Me.maineme_second_life_group.Controls.Add(Me.maineme_second_life_chg)
+        Me.maineme_second_life_group.Controls.Add(Me.maineme_second_life_chg_label)
         Me.maineme_second_life_group.Controls.Add(Me.maineme_second_life_chg_combo)
+        Me.maineme_second_life_group.Controls.Add(Me.maineme_second_life_chg)
         Me.maineme_second_life_group.Controls.Add(Me.maineme_second_life_datalist)
         Me.maineme_second_life_group.Controls.Add(Me.meineme_second_life_all_panel)
         Me.maineme_second_life_group.Location = New System.Drawing.Point(3, 3)
@@ -7780,13 +8126,14 @@ Partial Class Form1
         Me.maineme_second_life_chk.Text = "該当なし"
         Me.maineme_second_life_chk.UseVisualStyleBackColor = True
         '
-        'maineme_second_life_chg
+        'maineme_second_life_chg_label
         '
-        Me.maineme_second_life_chg.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.EmergencypattblBindingSource, "second_life_val", True))
-        Me.maineme_second_life_chg.Location = New System.Drawing.Point(77, 18)
-        Me.maineme_second_life_chg.Name = "maineme_second_life_chg"
-        Me.maineme_second_life_chg.Size = New System.Drawing.Size(90, 19)
-        Me.maineme_second_life_chg.TabIndex = 1
+        Me.maineme_second_life_chg_label.AutoSize = True
+        Me.maineme_second_life_chg_label.Location = New System.Drawing.Point(77, 22)
+        Me.maineme_second_life_chg_label.Name = "maineme_second_life_chg_label"
+        Me.maineme_second_life_chg_label.Size = New System.Drawing.Size(26, 12)
+        Me.maineme_second_life_chg_label.TabIndex = 1
+        Me.maineme_second_life_chg_label.Text = "変更"
         '
         'maineme_second_life_chg_combo
         '
@@ -7794,10 +8141,19 @@ Partial Class Form1
         Me.maineme_second_life_chg_combo.DataSource = Me.Changemst2BindingSource
         Me.maineme_second_life_chg_combo.DisplayMember = "change_name"
         Me.maineme_second_life_chg_combo.FormattingEnabled = True
-        Me.maineme_second_life_chg_combo.Location = New System.Drawing.Point(173, 18)
+        Me.maineme_second_life_chg_combo.Location = New System.Drawing.Point(105, 18)
         Me.maineme_second_life_chg_combo.Name = "maineme_second_life_chg_combo"
         Me.maineme_second_life_chg_combo.Size = New System.Drawing.Size(100, 20)
         Me.maineme_second_life_chg_combo.TabIndex = 2
+        Me.maineme_second_life_chg_combo.ValueMember = "change_name"
+        '
+        'maineme_second_life_chg
+        '
+        Me.maineme_second_life_chg.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.EmergencypattblBindingSource, "second_life_val", True))
+        Me.maineme_second_life_chg.Location = New System.Drawing.Point(211, 18)
+        Me.maineme_second_life_chg.Name = "maineme_second_life_chg"
+        Me.maineme_second_life_chg.Size = New System.Drawing.Size(90, 19)
+        Me.maineme_second_life_chg.TabIndex = 3
         '
         'maineme_second_life_datalist
         '
@@ -7809,7 +8165,7 @@ Partial Class Form1
         Me.maineme_second_life_datalist.Name = "maineme_second_life_datalist"
         Me.maineme_second_life_datalist.RowTemplate.Height = 21
         Me.maineme_second_life_datalist.Size = New System.Drawing.Size(957, 130)
-        Me.maineme_second_life_datalist.TabIndex = 3
+        Me.maineme_second_life_datalist.TabIndex = 4
         '
         'mainemesecondlife_yutoristartage_colum
         '
@@ -7867,7 +8223,7 @@ Partial Class Form1
         Me.meineme_second_life_all_panel.Location = New System.Drawing.Point(6, 176)
         Me.meineme_second_life_all_panel.Name = "meineme_second_life_all_panel"
         Me.meineme_second_life_all_panel.Size = New System.Drawing.Size(214, 29)
-        Me.meineme_second_life_all_panel.TabIndex = 4
+        Me.meineme_second_life_all_panel.TabIndex = 5
         '
         'maineme_second_life_all_label
         '
@@ -7926,6 +8282,7 @@ Partial Class Form1
         Me.maineme_arrd_found_combo.Name = "maineme_arrd_found_combo"
         Me.maineme_arrd_found_combo.Size = New System.Drawing.Size(100, 20)
         Me.maineme_arrd_found_combo.TabIndex = 1
+        Me.maineme_arrd_found_combo.ValueMember = "prepara_name"
         '
         'maineme_arrd_found
         '
@@ -7937,8 +8294,8 @@ Partial Class Form1
         '
         'maineme_child_lifeeve_tab
         '
-        Me.maineme_child_lifeeve_tab.Controls.Add(Me.maineme_child_edu_panel)
         Me.maineme_child_lifeeve_tab.Controls.Add(Me.maineme_child_mar_panel)
+        Me.maineme_child_lifeeve_tab.Controls.Add(Me.maineme_child_edu_panel)
         Me.maineme_child_lifeeve_tab.AutoScroll = True
         Me.maineme_child_lifeeve_tab.Location = New System.Drawing.Point(4, 22)
         Me.maineme_child_lifeeve_tab.Name = "maineme_child_lifeeve_tab"
@@ -7949,16 +8306,23 @@ Partial Class Form1
         '
         'maineme_child_edu_panel
         '
+        Me.maineme_child_edu_panel.AutoSize = True
+        Me.maineme_child_edu_panel.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
         Me.maineme_child_edu_panel.Controls.Add(Me.maineme_child_edu_group)
+        Me.maineme_child_edu_panel.Dock = System.Windows.Forms.DockStyle.Top
         Me.maineme_child_edu_panel.Location = New System.Drawing.Point(3, 3)
         Me.maineme_child_edu_panel.Name = "maineme_child_edu_panel"
+        Me.maineme_child_edu_panel.Padding = New System.Windows.Forms.Padding(3, 3, 3, 3)
         Me.maineme_child_edu_panel.Size = New System.Drawing.Size(975, 1111)
         Me.maineme_child_edu_panel.TabIndex = 0
         '
         'maineme_child_edu_group
         '
+        Me.maineme_child_edu_group.AutoSize = True
+        Me.maineme_child_edu_group.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
         Me.maineme_child_edu_group.Controls.Add(Me.maineme_child_edu_chk)
         Me.maineme_child_edu_group.Controls.Add(Me.maineme_child_edu_kind_att_label)
+        Me.maineme_child_edu_group.Controls.Add(Me.maineme_child_edu_all_panel)
         Me.maineme_child_edu_group.Controls.Add(Me.maineme_chi_edu8)
         Me.maineme_child_edu_group.Controls.Add(Me.maineme_chi_edu7)
         Me.maineme_child_edu_group.Controls.Add(Me.maineme_chi_edu6)
@@ -7967,9 +8331,10 @@ Partial Class Form1
         Me.maineme_child_edu_group.Controls.Add(Me.maineme_chi_edu3)
         Me.maineme_child_edu_group.Controls.Add(Me.maineme_chi_edu2)
         Me.maineme_child_edu_group.Controls.Add(Me.maineme_chi_edu1)
-        Me.maineme_child_edu_group.Controls.Add(Me.maineme_child_edu_all_panel)
+        Me.maineme_child_edu_group.Dock = System.Windows.Forms.DockStyle.Top
         Me.maineme_child_edu_group.Location = New System.Drawing.Point(3, 3)
         Me.maineme_child_edu_group.Name = "maineme_child_edu_group"
+        Me.maineme_child_edu_group.Padding = New System.Windows.Forms.Padding(6, 25, 6, 6)
         Me.maineme_child_edu_group.Size = New System.Drawing.Size(969, 1101)
         Me.maineme_child_edu_group.TabIndex = 0
         Me.maineme_child_edu_group.TabStop = False
@@ -7995,1313 +8360,945 @@ Partial Class Form1
         Me.maineme_child_edu_kind_att_label.TabIndex = 1
         Me.maineme_child_edu_kind_att_label.Text = "※幼稚園から大学までの教育費を入力してください。"
         '
-        'maineme_chi_edu8
-        '
-        Me.maineme_chi_edu8.Controls.Add(Me.maineme_chi_edu_grade_label8)
-        Me.maineme_chi_edu8.Controls.Add(Me.maineme_chi_edu_year_label8)
-        Me.maineme_chi_edu8.Controls.Add(Me.maineme_chi_edu_year_text8)
-        Me.maineme_chi_edu8.Controls.Add(Me.maineme_chi_edu_status_label8)
-        Me.maineme_chi_edu8.Controls.Add(Me.maineme_chi_edu_status_combo8)
-        Me.maineme_chi_edu8.Controls.Add(Me.maineme_chi_edu_fs_age_label8)
-        Me.maineme_chi_edu8.Controls.Add(Me.maineme_chi_edu_age_label8)
-        Me.maineme_chi_edu8.Controls.Add(Me.maineme_chi_edu_fsno_label8)
-        Me.maineme_chi_edu8.Controls.Add(Me.maineme_chi_edu_fsno_text8)
-        Me.maineme_chi_edu8.Controls.Add(Me.maineme_chi_edu_school_val_panel8)
-        Me.maineme_chi_edu8.Controls.Add(Me.maineme_chi_edu_school_type_panel8)
-        Me.maineme_chi_edu8.Controls.Add(Me.maineme_chi_edu_all_val_panel8)
-        Me.maineme_chi_edu8.Location = New System.Drawing.Point(6, 38)
-        Me.maineme_chi_edu8.Name = "maineme_chi_edu8"
-        Me.maineme_chi_edu8.Size = New System.Drawing.Size(957, 124)
-        Me.maineme_chi_edu8.TabIndex = 2
-        '
-        'maineme_chi_edu_grade_label8
-        '
-        Me.maineme_chi_edu_grade_label8.AutoSize = True
-        Me.maineme_chi_edu_grade_label8.Location = New System.Drawing.Point(413, 8)
-        Me.maineme_chi_edu_grade_label8.Name = "maineme_chi_edu_grade_label8"
-        Me.maineme_chi_edu_grade_label8.Size = New System.Drawing.Size(30, 12)
-        Me.maineme_chi_edu_grade_label8.TabIndex = 0
-        Me.maineme_chi_edu_grade_label8.Text = "年生"
-        '
-        'maineme_chi_edu_year_label8
-        '
-        Me.maineme_chi_edu_year_label8.AutoSize = True
-        Me.maineme_chi_edu_year_label8.Location = New System.Drawing.Point(351, 8)
-        Me.maineme_chi_edu_year_label8.Name = "maineme_chi_edu_year_label8"
-        Me.maineme_chi_edu_year_label8.Size = New System.Drawing.Size(30, 12)
-        Me.maineme_chi_edu_year_label8.TabIndex = 1
-        Me.maineme_chi_edu_year_label8.Text = "学年"
-        '
-        'maineme_chi_edu_year_text8
-        '
-        Me.maineme_chi_edu_year_text8.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_8BindingSource, "sch_status_grade", True))
-        Me.maineme_chi_edu_year_text8.Location = New System.Drawing.Point(387, 8)
-        Me.maineme_chi_edu_year_text8.Name = "maineme_chi_edu_year_text8"
-        Me.maineme_chi_edu_year_text8.Size = New System.Drawing.Size(20, 12)
-        Me.maineme_chi_edu_year_text8.TabIndex = 2
-        '
-        'maineme_chi_edu_status_label8
-        '
-        Me.maineme_chi_edu_status_label8.AutoSize = True
-        Me.maineme_chi_edu_status_label8.Location = New System.Drawing.Point(229, 8)
-        Me.maineme_chi_edu_status_label8.Name = "maineme_chi_edu_status_label8"
-        Me.maineme_chi_edu_status_label8.Size = New System.Drawing.Size(50, 12)
-        Me.maineme_chi_edu_status_label8.TabIndex = 3
-        Me.maineme_chi_edu_status_label8.Text = "就学状況"
-        '
-        'maineme_chi_edu_status_combo8
-        '
-        Me.maineme_chi_edu_status_combo8.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_8BindingSource, "sch_status_mno", True))
-        Me.maineme_chi_edu_status_combo8.Location = New System.Drawing.Point(285, 8)
-        Me.maineme_chi_edu_status_combo8.Name = "maineme_chi_edu_status_combo8"
-        Me.maineme_chi_edu_status_combo8.Size = New System.Drawing.Size(60, 12)
-        Me.maineme_chi_edu_status_combo8.TabIndex = 4
-        '
-        'maineme_chi_edu_fs_age_label8
-        '
-        Me.maineme_chi_edu_fs_age_label8.AutoSize = True
-        Me.maineme_chi_edu_fs_age_label8.Location = New System.Drawing.Point(183, 8)
-        Me.maineme_chi_edu_fs_age_label8.Name = "maineme_chi_edu_fs_age_label8"
-        Me.maineme_chi_edu_fs_age_label8.Size = New System.Drawing.Size(40, 12)
-        Me.maineme_chi_edu_fs_age_label8.TabIndex = 5
-        '
-        'maineme_chi_edu_age_label8
-        '
-        Me.maineme_chi_edu_age_label8.AutoSize = True
-        Me.maineme_chi_edu_age_label8.Location = New System.Drawing.Point(147, 8)
-        Me.maineme_chi_edu_age_label8.Name = "maineme_chi_edu_age_label8"
-        Me.maineme_chi_edu_age_label8.Size = New System.Drawing.Size(30, 12)
-        Me.maineme_chi_edu_age_label8.TabIndex = 6
-        Me.maineme_chi_edu_age_label8.Text = "年齢"
-        '
-        'maineme_chi_edu_fsno_label8
-        '
-        Me.maineme_chi_edu_fsno_label8.AutoSize = True
-        Me.maineme_chi_edu_fsno_label8.Location = New System.Drawing.Point(5, 8)
-        Me.maineme_chi_edu_fsno_label8.Name = "maineme_chi_edu_fsno_label8"
-        Me.maineme_chi_edu_fsno_label8.Size = New System.Drawing.Size(40, 12)
-        Me.maineme_chi_edu_fsno_label8.TabIndex = 7
-        Me.maineme_chi_edu_fsno_label8.Text = "お子様"
-        '
-        'maineme_chi_edu_fsno_text8
-        '
-        Me.maineme_chi_edu_fsno_text8.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_8BindingSource, "child_edu_fs_no", True))
-        Me.maineme_chi_edu_fsno_text8.Location = New System.Drawing.Point(51, 8)
-        Me.maineme_chi_edu_fsno_text8.Name = "maineme_chi_edu_fsno_text8"
-        Me.maineme_chi_edu_fsno_text8.Size = New System.Drawing.Size(90, 12)
-        Me.maineme_chi_edu_fsno_text8.TabIndex = 8
-        '
-        'maineme_chi_edu_school_val_panel8
-        '
-        Me.maineme_chi_edu_school_val_panel8.Controls.Add(Me.maineme_chi_edu_college_school_val8)
-        Me.maineme_chi_edu_school_val_panel8.Controls.Add(Me.maineme_chi_edu_mid_school_val8)
-        Me.maineme_chi_edu_school_val_panel8.Controls.Add(Me.maineme_chi_edu_kind_school_val8)
-        Me.maineme_chi_edu_school_val_panel8.Controls.Add(Me.maineme_chi_edu_colleges_val_label8)
-        Me.maineme_chi_edu_school_val_panel8.Controls.Add(Me.maineme_chi_edu_college_val_det_btn8)
-        Me.maineme_chi_edu_school_val_panel8.Controls.Add(Me.maineme_chi_edu_college_val_label8)
-        Me.maineme_chi_edu_school_val_panel8.Controls.Add(Me.maineme_chi_edu_high_val_det_btn8)
-        Me.maineme_chi_edu_school_val_panel8.Controls.Add(Me.maineme_chi_edu_high_val_label8)
-        Me.maineme_chi_edu_school_val_panel8.Controls.Add(Me.maineme_chi_edu_mid_val_det_btn8)
-        Me.maineme_chi_edu_school_val_panel8.Controls.Add(Me.maineme_chi_edu_mid_val_label8)
-        Me.maineme_chi_edu_school_val_panel8.Controls.Add(Me.maineme_chi_edu_ele_val_det_btn8)
-        Me.maineme_chi_edu_school_val_panel8.Controls.Add(Me.maineme_chi_edu_ele_val_label8)
-        Me.maineme_chi_edu_school_val_panel8.Controls.Add(Me.maineme_chi_edu_kind_val_det_btn8)
-        Me.maineme_chi_edu_school_val_panel8.Controls.Add(Me.maineme_chi_edu_kind_val_label8)
-        Me.maineme_chi_edu_school_val_panel8.Controls.Add(Me.maineme_chi_edu_school_val_label8)
-        Me.maineme_chi_edu_school_val_panel8.Controls.Add(Me.maineme_chi_edu_all_val_label8)
-        Me.maineme_chi_edu_school_val_panel8.Controls.Add(Me.maineme_chi_edu_ele_school_val8)
-        Me.maineme_chi_edu_school_val_panel8.Controls.Add(Me.maineme_chi_edu_high_school_val8)
-        Me.maineme_chi_edu_school_val_panel8.Controls.Add(Me.maineme_chi_edu_school_test_val_btn8)
-        Me.maineme_chi_edu_school_val_panel8.Location = New System.Drawing.Point(3, 74)
-        Me.maineme_chi_edu_school_val_panel8.Name = "maineme_chi_edu_school_val_panel8"
-        Me.maineme_chi_edu_school_val_panel8.Size = New System.Drawing.Size(845, 46)
-        Me.maineme_chi_edu_school_val_panel8.TabIndex = 9
-        '
-        'maineme_chi_edu_college_school_val8
-        '
-        Me.maineme_chi_edu_college_school_val8.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_8BindingSource, "univ_school_val", True))
-        Me.maineme_chi_edu_college_school_val8.Location = New System.Drawing.Point(510, 19)
-        Me.maineme_chi_edu_college_school_val8.Name = "maineme_chi_edu_college_school_val8"
-        Me.maineme_chi_edu_college_school_val8.Size = New System.Drawing.Size(58, 19)
-        Me.maineme_chi_edu_college_school_val8.TabIndex = 0
-        '
-        'maineme_chi_edu_mid_school_val8
-        '
-        Me.maineme_chi_edu_mid_school_val8.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_8BindingSource, "mid_school_val", True))
-        Me.maineme_chi_edu_mid_school_val8.Location = New System.Drawing.Point(290, 19)
-        Me.maineme_chi_edu_mid_school_val8.Name = "maineme_chi_edu_mid_school_val8"
-        Me.maineme_chi_edu_mid_school_val8.Size = New System.Drawing.Size(58, 19)
-        Me.maineme_chi_edu_mid_school_val8.TabIndex = 1
-        '
-        'maineme_chi_edu_kind_school_val8
-        '
-        Me.maineme_chi_edu_kind_school_val8.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_8BindingSource, "kind_school_val", True))
-        Me.maineme_chi_edu_kind_school_val8.Location = New System.Drawing.Point(70, 19)
-        Me.maineme_chi_edu_kind_school_val8.Name = "maineme_chi_edu_kind_school_val8"
-        Me.maineme_chi_edu_kind_school_val8.Size = New System.Drawing.Size(58, 19)
-        Me.maineme_chi_edu_kind_school_val8.TabIndex = 2
-        '
-        'maineme_chi_edu_colleges_val_label8
-        '
-        Me.maineme_chi_edu_colleges_val_label8.AutoSize = True
-        Me.maineme_chi_edu_colleges_val_label8.Location = New System.Drawing.Point(620, 3)
-        Me.maineme_chi_edu_colleges_val_label8.Name = "maineme_chi_edu_colleges_val_label8"
-        Me.maineme_chi_edu_colleges_val_label8.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_colleges_val_label8.TabIndex = 3
-        Me.maineme_chi_edu_colleges_val_label8.Text = "大学等"
-        '
-        'maineme_chi_edu_college_val_det_btn8
-        '
-        Me.maineme_chi_edu_college_val_det_btn8.Location = New System.Drawing.Point(570, 18)
-        Me.maineme_chi_edu_college_val_det_btn8.Name = "maineme_chi_edu_college_val_det_btn8"
-        Me.maineme_chi_edu_college_val_det_btn8.Size = New System.Drawing.Size(40, 21)
-        Me.maineme_chi_edu_college_val_det_btn8.TabIndex = 4
-        Me.maineme_chi_edu_college_val_det_btn8.Text = "詳細"
-        Me.maineme_chi_edu_college_val_det_btn8.UseVisualStyleBackColor = True
-        '
-        'maineme_chi_edu_college_val_label8
-        '
-        Me.maineme_chi_edu_college_val_label8.AutoSize = True
-        Me.maineme_chi_edu_college_val_label8.Location = New System.Drawing.Point(510, 3)
-        Me.maineme_chi_edu_college_val_label8.Name = "maineme_chi_edu_college_val_label8"
-        Me.maineme_chi_edu_college_val_label8.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_college_val_label8.TabIndex = 5
-        Me.maineme_chi_edu_college_val_label8.Text = "大学"
-        '
-        'maineme_chi_edu_high_val_det_btn8
-        '
-        Me.maineme_chi_edu_high_val_det_btn8.Location = New System.Drawing.Point(460, 18)
-        Me.maineme_chi_edu_high_val_det_btn8.Name = "maineme_chi_edu_high_val_det_btn8"
-        Me.maineme_chi_edu_high_val_det_btn8.Size = New System.Drawing.Size(40, 21)
-        Me.maineme_chi_edu_high_val_det_btn8.TabIndex = 6
-        Me.maineme_chi_edu_high_val_det_btn8.Text = "詳細"
-        Me.maineme_chi_edu_high_val_det_btn8.UseVisualStyleBackColor = True
-        '
-        'maineme_chi_edu_high_val_label8
-        '
-        Me.maineme_chi_edu_high_val_label8.AutoSize = True
-        Me.maineme_chi_edu_high_val_label8.Location = New System.Drawing.Point(400, 3)
-        Me.maineme_chi_edu_high_val_label8.Name = "maineme_chi_edu_high_val_label8"
-        Me.maineme_chi_edu_high_val_label8.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_high_val_label8.TabIndex = 7
-        Me.maineme_chi_edu_high_val_label8.Text = "高校"
-        '
-        'maineme_chi_edu_mid_val_det_btn8
-        '
-        Me.maineme_chi_edu_mid_val_det_btn8.Location = New System.Drawing.Point(350, 18)
-        Me.maineme_chi_edu_mid_val_det_btn8.Name = "maineme_chi_edu_mid_val_det_btn8"
-        Me.maineme_chi_edu_mid_val_det_btn8.Size = New System.Drawing.Size(40, 21)
-        Me.maineme_chi_edu_mid_val_det_btn8.TabIndex = 8
-        Me.maineme_chi_edu_mid_val_det_btn8.Text = "詳細"
-        Me.maineme_chi_edu_mid_val_det_btn8.UseVisualStyleBackColor = True
-        '
-        'maineme_chi_edu_mid_val_label8
-        '
-        Me.maineme_chi_edu_mid_val_label8.AutoSize = True
-        Me.maineme_chi_edu_mid_val_label8.Location = New System.Drawing.Point(290, 3)
-        Me.maineme_chi_edu_mid_val_label8.Name = "maineme_chi_edu_mid_val_label8"
-        Me.maineme_chi_edu_mid_val_label8.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_mid_val_label8.TabIndex = 9
-        Me.maineme_chi_edu_mid_val_label8.Text = "中学校"
-        '
-        'maineme_chi_edu_ele_val_det_btn8
-        '
-        Me.maineme_chi_edu_ele_val_det_btn8.Location = New System.Drawing.Point(240, 18)
-        Me.maineme_chi_edu_ele_val_det_btn8.Name = "maineme_chi_edu_ele_val_det_btn8"
-        Me.maineme_chi_edu_ele_val_det_btn8.Size = New System.Drawing.Size(40, 21)
-        Me.maineme_chi_edu_ele_val_det_btn8.TabIndex = 10
-        Me.maineme_chi_edu_ele_val_det_btn8.Text = "詳細"
-        Me.maineme_chi_edu_ele_val_det_btn8.UseVisualStyleBackColor = True
-        '
-        'maineme_chi_edu_ele_val_label8
-        '
-        Me.maineme_chi_edu_ele_val_label8.AutoSize = True
-        Me.maineme_chi_edu_ele_val_label8.Location = New System.Drawing.Point(180, 3)
-        Me.maineme_chi_edu_ele_val_label8.Name = "maineme_chi_edu_ele_val_label8"
-        Me.maineme_chi_edu_ele_val_label8.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_ele_val_label8.TabIndex = 11
-        Me.maineme_chi_edu_ele_val_label8.Text = "小学校"
-        '
-        'maineme_chi_edu_kind_val_det_btn8
-        '
-        Me.maineme_chi_edu_kind_val_det_btn8.Location = New System.Drawing.Point(130, 18)
-        Me.maineme_chi_edu_kind_val_det_btn8.Name = "maineme_chi_edu_kind_val_det_btn8"
-        Me.maineme_chi_edu_kind_val_det_btn8.Size = New System.Drawing.Size(40, 21)
-        Me.maineme_chi_edu_kind_val_det_btn8.TabIndex = 12
-        Me.maineme_chi_edu_kind_val_det_btn8.Text = "詳細"
-        Me.maineme_chi_edu_kind_val_det_btn8.UseVisualStyleBackColor = True
-        '
-        'maineme_chi_edu_kind_val_label8
-        '
-        Me.maineme_chi_edu_kind_val_label8.AutoSize = True
-        Me.maineme_chi_edu_kind_val_label8.Location = New System.Drawing.Point(70, 3)
-        Me.maineme_chi_edu_kind_val_label8.Name = "maineme_chi_edu_kind_val_label8"
-        Me.maineme_chi_edu_kind_val_label8.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_kind_val_label8.TabIndex = 13
-        Me.maineme_chi_edu_kind_val_label8.Text = "幼稚園"
-        '
-        'maineme_chi_edu_school_val_label8
-        '
-        Me.maineme_chi_edu_school_val_label8.AutoSize = True
-        Me.maineme_chi_edu_school_val_label8.Location = New System.Drawing.Point(5, 24)
-        Me.maineme_chi_edu_school_val_label8.Name = "maineme_chi_edu_school_val_label8"
-        Me.maineme_chi_edu_school_val_label8.Size = New System.Drawing.Size(60, 12)
-        Me.maineme_chi_edu_school_val_label8.TabIndex = 14
-        Me.maineme_chi_edu_school_val_label8.Text = "教育費"
-        '
-        'maineme_chi_edu_all_val_label8
-        '
-        Me.maineme_chi_edu_all_val_label8.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_8BindingSource, "all_val", True))
-        Me.maineme_chi_edu_all_val_label8.Location = New System.Drawing.Point(3, 17)
-        Me.maineme_chi_edu_all_val_label8.Name = "maineme_chi_edu_all_val_label8"
-        Me.maineme_chi_edu_all_val_label8.Size = New System.Drawing.Size(80, 12)
-        Me.maineme_chi_edu_all_val_label8.TabIndex = 15
-        '
-        'maineme_chi_edu_ele_school_val8
-        '
-        Me.maineme_chi_edu_ele_school_val8.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_8BindingSource, "ele_school_val", True))
-        Me.maineme_chi_edu_ele_school_val8.Location = New System.Drawing.Point(180, 19)
-        Me.maineme_chi_edu_ele_school_val8.Name = "maineme_chi_edu_ele_school_val8"
-        Me.maineme_chi_edu_ele_school_val8.Size = New System.Drawing.Size(58, 19)
-        Me.maineme_chi_edu_ele_school_val8.TabIndex = 16
-        '
-        'maineme_chi_edu_high_school_val8
-        '
-        Me.maineme_chi_edu_high_school_val8.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_8BindingSource, "high_school_val", True))
-        Me.maineme_chi_edu_high_school_val8.Location = New System.Drawing.Point(400, 19)
-        Me.maineme_chi_edu_high_school_val8.Name = "maineme_chi_edu_high_school_val8"
-        Me.maineme_chi_edu_high_school_val8.Size = New System.Drawing.Size(58, 19)
-        Me.maineme_chi_edu_high_school_val8.TabIndex = 17
-        '
-        'maineme_chi_edu_school_test_val_btn8
-        '
-        Me.maineme_chi_edu_school_test_val_btn8.Location = New System.Drawing.Point(620, 17)
-        Me.maineme_chi_edu_school_test_val_btn8.Name = "maineme_chi_edu_school_test_val_btn8"
-        Me.maineme_chi_edu_school_test_val_btn8.Size = New System.Drawing.Size(100, 23)
-        Me.maineme_chi_edu_school_test_val_btn8.TabIndex = 18
-        Me.maineme_chi_edu_school_test_val_btn8.Text = "教育費参考資料"
-        Me.maineme_chi_edu_school_test_val_btn8.UseVisualStyleBackColor = True
-        '
-        'maineme_chi_edu_school_type_panel8
-        '
-        Me.maineme_chi_edu_school_type_panel8.Controls.Add(Me.maineme_chi_edu_area_mno8)
-        Me.maineme_chi_edu_school_type_panel8.Controls.Add(Me.maineme_chi_edu_area_label8)
-        Me.maineme_chi_edu_school_type_panel8.Controls.Add(Me.maineme_chi_edu_study_mno8)
-        Me.maineme_chi_edu_school_type_panel8.Controls.Add(Me.maineme_chi_edu_colleges_label8)
-        Me.maineme_chi_edu_school_type_panel8.Controls.Add(Me.maineme_chi_edu_college_mno8)
-        Me.maineme_chi_edu_school_type_panel8.Controls.Add(Me.maineme_chi_edu_high_school_mno8)
-        Me.maineme_chi_edu_school_type_panel8.Controls.Add(Me.maineme_chi_edu_mid_school_mno8)
-        Me.maineme_chi_edu_school_type_panel8.Controls.Add(Me.maineme_chi_edu_ele_school_mno8)
-        Me.maineme_chi_edu_school_type_panel8.Controls.Add(Me.maineme_chi_edu_kind_school_mno8)
-        Me.maineme_chi_edu_school_type_panel8.Controls.Add(Me.maineme_chi_edu_school_type_label8)
-        Me.maineme_chi_edu_school_type_panel8.Controls.Add(Me.maineme_chi_edu_college_label8)
-        Me.maineme_chi_edu_school_type_panel8.Controls.Add(Me.maineme_chi_edu_high_school_label8)
-        Me.maineme_chi_edu_school_type_panel8.Controls.Add(Me.maineme_chi_edu_mid_school_label8)
-        Me.maineme_chi_edu_school_type_panel8.Controls.Add(Me.maineme_chi_edu_ele_school_label8)
-        Me.maineme_chi_edu_school_type_panel8.Controls.Add(Me.maineme_chi_edu_kind_school_label8)
-        Me.maineme_chi_edu_school_type_panel8.Location = New System.Drawing.Point(3, 26)
-        Me.maineme_chi_edu_school_type_panel8.Name = "maineme_chi_edu_school_type_panel8"
-        Me.maineme_chi_edu_school_type_panel8.Size = New System.Drawing.Size(947, 46)
-        Me.maineme_chi_edu_school_type_panel8.TabIndex = 10
-        '
-        'maineme_chi_edu_area_mno8
-        '
-        Me.maineme_chi_edu_area_mno8.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_8BindingSource, "area_mno", True))
-        Me.maineme_chi_edu_area_mno8.DataSource = Me.Areamst71BindingSource
-        Me.maineme_chi_edu_area_mno8.DisplayMember = "area_name"
-        Me.maineme_chi_edu_area_mno8.FormattingEnabled = True
-        Me.maineme_chi_edu_area_mno8.Location = New System.Drawing.Point(730, 19)
-        Me.maineme_chi_edu_area_mno8.Name = "maineme_chi_edu_area_mno8"
-        Me.maineme_chi_edu_area_mno8.Size = New System.Drawing.Size(100, 20)
-        Me.maineme_chi_edu_area_mno8.TabIndex = 0
-        '
-        'maineme_chi_edu_area_label8
-        '
-        Me.maineme_chi_edu_area_label8.AutoSize = True
-        Me.maineme_chi_edu_area_label8.Location = New System.Drawing.Point(730, 3)
-        Me.maineme_chi_edu_area_label8.Name = "maineme_chi_edu_area_label8"
-        Me.maineme_chi_edu_area_label8.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_area_label8.TabIndex = 1
-        Me.maineme_chi_edu_area_label8.Text = "住まい"
-        '
-        'maineme_chi_edu_study_mno8
-        '
-        Me.maineme_chi_edu_study_mno8.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_8BindingSource, "study_mno", True))
-        Me.maineme_chi_edu_study_mno8.DataSource = Me.Studymst71BindingSource
-        Me.maineme_chi_edu_study_mno8.DisplayMember = "study_name"
-        Me.maineme_chi_edu_study_mno8.FormattingEnabled = True
-        Me.maineme_chi_edu_study_mno8.Location = New System.Drawing.Point(620, 19)
-        Me.maineme_chi_edu_study_mno8.Name = "maineme_chi_edu_study_mno8"
-        Me.maineme_chi_edu_study_mno8.Size = New System.Drawing.Size(100, 20)
-        Me.maineme_chi_edu_study_mno8.TabIndex = 2
-        '
-        'maineme_chi_edu_colleges_label8
-        '
-        Me.maineme_chi_edu_colleges_label8.AutoSize = True
-        Me.maineme_chi_edu_colleges_label8.Location = New System.Drawing.Point(620, 3)
-        Me.maineme_chi_edu_colleges_label8.Name = "maineme_chi_edu_colleges_label8"
-        Me.maineme_chi_edu_colleges_label8.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_colleges_label8.TabIndex = 3
-        Me.maineme_chi_edu_colleges_label8.Text = "学部"
-        '
-        'maineme_chi_edu_college_mno8
-        '
-        Me.maineme_chi_edu_college_mno8.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_8BindingSource, "collenge_mno", True))
-        Me.maineme_chi_edu_college_mno8.DataSource = Me.Collengemst71BindingSource
-        Me.maineme_chi_edu_college_mno8.DisplayMember = "collenge_name"
-        Me.maineme_chi_edu_college_mno8.FormattingEnabled = True
-        Me.maineme_chi_edu_college_mno8.Location = New System.Drawing.Point(510, 19)
-        Me.maineme_chi_edu_college_mno8.Name = "maineme_chi_edu_college_mno8"
-        Me.maineme_chi_edu_college_mno8.Size = New System.Drawing.Size(100, 20)
-        Me.maineme_chi_edu_college_mno8.TabIndex = 4
-        '
-        'maineme_chi_edu_high_school_mno8
-        '
-        Me.maineme_chi_edu_high_school_mno8.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_8BindingSource, "high_school_mno", True))
-        Me.maineme_chi_edu_high_school_mno8.DataSource = Me.Schoolmstme7BindingSource
-        Me.maineme_chi_edu_high_school_mno8.DisplayMember = "school_name"
-        Me.maineme_chi_edu_high_school_mno8.FormattingEnabled = True
-        Me.maineme_chi_edu_high_school_mno8.Location = New System.Drawing.Point(400, 19)
-        Me.maineme_chi_edu_high_school_mno8.Name = "maineme_chi_edu_high_school_mno8"
-        Me.maineme_chi_edu_high_school_mno8.Size = New System.Drawing.Size(100, 20)
-        Me.maineme_chi_edu_high_school_mno8.TabIndex = 5
-        '
-        'maineme_chi_edu_mid_school_mno8
-        '
-        Me.maineme_chi_edu_mid_school_mno8.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_8BindingSource, "mid_school_mno", True))
-        Me.maineme_chi_edu_mid_school_mno8.DataSource = Me.Schoolmstme71BindingSource
-        Me.maineme_chi_edu_mid_school_mno8.DisplayMember = "school_name"
-        Me.maineme_chi_edu_mid_school_mno8.FormattingEnabled = True
-        Me.maineme_chi_edu_mid_school_mno8.Location = New System.Drawing.Point(290, 19)
-        Me.maineme_chi_edu_mid_school_mno8.Name = "maineme_chi_edu_mid_school_mno8"
-        Me.maineme_chi_edu_mid_school_mno8.Size = New System.Drawing.Size(100, 20)
-        Me.maineme_chi_edu_mid_school_mno8.TabIndex = 6
-        '
-        'maineme_chi_edu_ele_school_mno8
-        '
-        Me.maineme_chi_edu_ele_school_mno8.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_8BindingSource, "ele_school_mno", True))
-        Me.maineme_chi_edu_ele_school_mno8.DataSource = Me.Schoolmstme72BindingSource
-        Me.maineme_chi_edu_ele_school_mno8.DisplayMember = "school_name"
-        Me.maineme_chi_edu_ele_school_mno8.FormattingEnabled = True
-        Me.maineme_chi_edu_ele_school_mno8.Location = New System.Drawing.Point(180, 19)
-        Me.maineme_chi_edu_ele_school_mno8.Name = "maineme_chi_edu_ele_school_mno8"
-        Me.maineme_chi_edu_ele_school_mno8.Size = New System.Drawing.Size(100, 20)
-        Me.maineme_chi_edu_ele_school_mno8.TabIndex = 7
-        '
-        'maineme_chi_edu_kind_school_mno8
-        '
-        Me.maineme_chi_edu_kind_school_mno8.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_8BindingSource, "kind_school_mno", True))
-        Me.maineme_chi_edu_kind_school_mno8.DataSource = Me.Schoolmstme73BindingSource
-        Me.maineme_chi_edu_kind_school_mno8.DisplayMember = "school_name"
-        Me.maineme_chi_edu_kind_school_mno8.FormattingEnabled = True
-        Me.maineme_chi_edu_kind_school_mno8.Location = New System.Drawing.Point(70, 19)
-        Me.maineme_chi_edu_kind_school_mno8.Name = "maineme_chi_edu_kind_school_mno8"
-        Me.maineme_chi_edu_kind_school_mno8.Size = New System.Drawing.Size(100, 20)
-        Me.maineme_chi_edu_kind_school_mno8.TabIndex = 8
-        '
-        'maineme_chi_edu_school_type_label8
-        '
-        Me.maineme_chi_edu_school_type_label8.AutoSize = True
-        Me.maineme_chi_edu_school_type_label8.Location = New System.Drawing.Point(5, 24)
-        Me.maineme_chi_edu_school_type_label8.Name = "maineme_chi_edu_school_type_label8"
-        Me.maineme_chi_edu_school_type_label8.Size = New System.Drawing.Size(60, 12)
-        Me.maineme_chi_edu_school_type_label8.TabIndex = 9
-        Me.maineme_chi_edu_school_type_label8.Text = "学校種別"
-        '
-        'maineme_chi_edu_college_label8
-        '
-        Me.maineme_chi_edu_college_label8.AutoSize = True
-        Me.maineme_chi_edu_college_label8.Location = New System.Drawing.Point(510, 3)
-        Me.maineme_chi_edu_college_label8.Name = "maineme_chi_edu_college_label8"
-        Me.maineme_chi_edu_college_label8.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_college_label8.TabIndex = 10
-        Me.maineme_chi_edu_college_label8.Text = "大学"
-        '
-        'maineme_chi_edu_high_school_label8
-        '
-        Me.maineme_chi_edu_high_school_label8.AutoSize = True
-        Me.maineme_chi_edu_high_school_label8.Location = New System.Drawing.Point(400, 3)
-        Me.maineme_chi_edu_high_school_label8.Name = "maineme_chi_edu_high_school_label8"
-        Me.maineme_chi_edu_high_school_label8.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_high_school_label8.TabIndex = 11
-        Me.maineme_chi_edu_high_school_label8.Text = "高校"
-        '
-        'maineme_chi_edu_mid_school_label8
-        '
-        Me.maineme_chi_edu_mid_school_label8.AutoSize = True
-        Me.maineme_chi_edu_mid_school_label8.Location = New System.Drawing.Point(290, 3)
-        Me.maineme_chi_edu_mid_school_label8.Name = "maineme_chi_edu_mid_school_label8"
-        Me.maineme_chi_edu_mid_school_label8.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_mid_school_label8.TabIndex = 12
-        Me.maineme_chi_edu_mid_school_label8.Text = "中学校"
-        '
-        'maineme_chi_edu_ele_school_label8
-        '
-        Me.maineme_chi_edu_ele_school_label8.AutoSize = True
-        Me.maineme_chi_edu_ele_school_label8.Location = New System.Drawing.Point(180, 3)
-        Me.maineme_chi_edu_ele_school_label8.Name = "maineme_chi_edu_ele_school_label8"
-        Me.maineme_chi_edu_ele_school_label8.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_ele_school_label8.TabIndex = 13
-        Me.maineme_chi_edu_ele_school_label8.Text = "小学校"
-        '
-        'maineme_chi_edu_kind_school_label8
-        '
-        Me.maineme_chi_edu_kind_school_label8.AutoSize = True
-        Me.maineme_chi_edu_kind_school_label8.Location = New System.Drawing.Point(70, 3)
-        Me.maineme_chi_edu_kind_school_label8.Name = "maineme_chi_edu_kind_school_label8"
-        Me.maineme_chi_edu_kind_school_label8.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_kind_school_label8.TabIndex = 14
-        Me.maineme_chi_edu_kind_school_label8.Text = "幼稚園"
-        '
-        'maineme_chi_edu_all_val_panel8
-        '
-        Me.maineme_chi_edu_all_val_panel8.Controls.Add(Me.maineme_chi_edu_all_vals_label8)
-        Me.maineme_chi_edu_all_val_panel8.Controls.Add(Me.maineme_chi_edu_all_upval_label8)
-        Me.maineme_chi_edu_all_val_panel8.Location = New System.Drawing.Point(851, 74)
-        Me.maineme_chi_edu_all_val_panel8.Name = "maineme_chi_edu_all_val_panel8"
-        Me.maineme_chi_edu_all_val_panel8.Size = New System.Drawing.Size(97, 46)
-        Me.maineme_chi_edu_all_val_panel8.TabIndex = 11
-        '
-        'maineme_chi_edu_all_vals_label8
-        '
-        Me.maineme_chi_edu_all_vals_label8.AutoSize = True
-        Me.maineme_chi_edu_all_vals_label8.Location = New System.Drawing.Point(3, 3)
-        Me.maineme_chi_edu_all_vals_label8.Name = "maineme_chi_edu_all_vals_label8"
-        Me.maineme_chi_edu_all_vals_label8.Size = New System.Drawing.Size(60, 12)
-        Me.maineme_chi_edu_all_vals_label8.TabIndex = 0
-        Me.maineme_chi_edu_all_vals_label8.Text = "合計金額"
-        '
-        'maineme_chi_edu_all_upval_label8
-        '
-        Me.maineme_chi_edu_all_upval_label8.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_8BindingSource, "upall_val", True))
-        Me.maineme_chi_edu_all_upval_label8.Location = New System.Drawing.Point(3, 30)
-        Me.maineme_chi_edu_all_upval_label8.Name = "maineme_chi_edu_all_upval_label8"
-        Me.maineme_chi_edu_all_upval_label8.Size = New System.Drawing.Size(80, 12)
-        Me.maineme_chi_edu_all_upval_label8.TabIndex = 1
-        '
-        'maineme_chi_edu7
-        '
-        Me.maineme_chi_edu7.Controls.Add(Me.maineme_chi_edu_grade_label7)
-        Me.maineme_chi_edu7.Controls.Add(Me.maineme_chi_edu_year_label7)
-        Me.maineme_chi_edu7.Controls.Add(Me.maineme_chi_edu_year_text7)
-        Me.maineme_chi_edu7.Controls.Add(Me.maineme_chi_edu_status_label7)
-        Me.maineme_chi_edu7.Controls.Add(Me.maineme_chi_edu_status_combo7)
-        Me.maineme_chi_edu7.Controls.Add(Me.maineme_chi_edu_fs_age_label7)
-        Me.maineme_chi_edu7.Controls.Add(Me.maineme_chi_edu_age_label7)
-        Me.maineme_chi_edu7.Controls.Add(Me.maineme_chi_edu_fsno_label7)
-        Me.maineme_chi_edu7.Controls.Add(Me.maineme_chi_edu_fsno_text7)
-        Me.maineme_chi_edu7.Controls.Add(Me.maineme_chi_edu_school_val_panel7)
-        Me.maineme_chi_edu7.Controls.Add(Me.maineme_chi_edu_school_type_panel7)
-        Me.maineme_chi_edu7.Controls.Add(Me.maineme_chi_edu_all_val_panel7)
-        Me.maineme_chi_edu7.Location = New System.Drawing.Point(6, 166)
-        Me.maineme_chi_edu7.Name = "maineme_chi_edu7"
-        Me.maineme_chi_edu7.Size = New System.Drawing.Size(957, 124)
-        Me.maineme_chi_edu7.TabIndex = 3
-        '
-        'maineme_chi_edu_grade_label7
-        '
-        Me.maineme_chi_edu_grade_label7.AutoSize = True
-        Me.maineme_chi_edu_grade_label7.Location = New System.Drawing.Point(413, 8)
-        Me.maineme_chi_edu_grade_label7.Name = "maineme_chi_edu_grade_label7"
-        Me.maineme_chi_edu_grade_label7.Size = New System.Drawing.Size(30, 12)
-        Me.maineme_chi_edu_grade_label7.TabIndex = 0
-        Me.maineme_chi_edu_grade_label7.Text = "年生"
-        '
-        'maineme_chi_edu_year_label7
-        '
-        Me.maineme_chi_edu_year_label7.AutoSize = True
-        Me.maineme_chi_edu_year_label7.Location = New System.Drawing.Point(351, 8)
-        Me.maineme_chi_edu_year_label7.Name = "maineme_chi_edu_year_label7"
-        Me.maineme_chi_edu_year_label7.Size = New System.Drawing.Size(30, 12)
-        Me.maineme_chi_edu_year_label7.TabIndex = 1
-        Me.maineme_chi_edu_year_label7.Text = "学年"
-        '
-        'maineme_chi_edu_year_text7
-        '
-        Me.maineme_chi_edu_year_text7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_7BindingSource, "sch_status_grade", True))
-        Me.maineme_chi_edu_year_text7.Location = New System.Drawing.Point(387, 8)
-        Me.maineme_chi_edu_year_text7.Name = "maineme_chi_edu_year_text7"
-        Me.maineme_chi_edu_year_text7.Size = New System.Drawing.Size(20, 12)
-        Me.maineme_chi_edu_year_text7.TabIndex = 2
-        '
-        'maineme_chi_edu_status_label7
-        '
-        Me.maineme_chi_edu_status_label7.AutoSize = True
-        Me.maineme_chi_edu_status_label7.Location = New System.Drawing.Point(229, 8)
-        Me.maineme_chi_edu_status_label7.Name = "maineme_chi_edu_status_label7"
-        Me.maineme_chi_edu_status_label7.Size = New System.Drawing.Size(50, 12)
-        Me.maineme_chi_edu_status_label7.TabIndex = 3
-        Me.maineme_chi_edu_status_label7.Text = "就学状況"
-        '
-        'maineme_chi_edu_status_combo7
-        '
-        Me.maineme_chi_edu_status_combo7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_7BindingSource, "sch_status_mno", True))
-        Me.maineme_chi_edu_status_combo7.Location = New System.Drawing.Point(285, 8)
-        Me.maineme_chi_edu_status_combo7.Name = "maineme_chi_edu_status_combo7"
-        Me.maineme_chi_edu_status_combo7.Size = New System.Drawing.Size(60, 12)
-        Me.maineme_chi_edu_status_combo7.TabIndex = 4
-        '
-        'maineme_chi_edu_fs_age_label7
-        '
-        Me.maineme_chi_edu_fs_age_label7.AutoSize = True
-        Me.maineme_chi_edu_fs_age_label7.Location = New System.Drawing.Point(183, 8)
-        Me.maineme_chi_edu_fs_age_label7.Name = "maineme_chi_edu_fs_age_label7"
-        Me.maineme_chi_edu_fs_age_label7.Size = New System.Drawing.Size(40, 12)
-        Me.maineme_chi_edu_fs_age_label7.TabIndex = 5
-        '
-        'maineme_chi_edu_age_label7
-        '
-        Me.maineme_chi_edu_age_label7.AutoSize = True
-        Me.maineme_chi_edu_age_label7.Location = New System.Drawing.Point(147, 8)
-        Me.maineme_chi_edu_age_label7.Name = "maineme_chi_edu_age_label7"
-        Me.maineme_chi_edu_age_label7.Size = New System.Drawing.Size(30, 12)
-        Me.maineme_chi_edu_age_label7.TabIndex = 6
-        Me.maineme_chi_edu_age_label7.Text = "年齢"
-        '
-        'maineme_chi_edu_fsno_label7
-        '
-        Me.maineme_chi_edu_fsno_label7.AutoSize = True
-        Me.maineme_chi_edu_fsno_label7.Location = New System.Drawing.Point(5, 8)
-        Me.maineme_chi_edu_fsno_label7.Name = "maineme_chi_edu_fsno_label7"
-        Me.maineme_chi_edu_fsno_label7.Size = New System.Drawing.Size(40, 12)
-        Me.maineme_chi_edu_fsno_label7.TabIndex = 7
-        Me.maineme_chi_edu_fsno_label7.Text = "お子様"
-        '
-        'maineme_chi_edu_fsno_text7
-        '
-        Me.maineme_chi_edu_fsno_text7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_7BindingSource, "child_edu_fs_no", True))
-        Me.maineme_chi_edu_fsno_text7.Location = New System.Drawing.Point(51, 8)
-        Me.maineme_chi_edu_fsno_text7.Name = "maineme_chi_edu_fsno_text7"
-        Me.maineme_chi_edu_fsno_text7.Size = New System.Drawing.Size(90, 12)
-        Me.maineme_chi_edu_fsno_text7.TabIndex = 8
-        '
-        'maineme_chi_edu_school_val_panel7
-        '
-        Me.maineme_chi_edu_school_val_panel7.Controls.Add(Me.maineme_chi_edu_mid_school_val7)
-        Me.maineme_chi_edu_school_val_panel7.Controls.Add(Me.maineme_chi_edu_kind_school_val7)
-        Me.maineme_chi_edu_school_val_panel7.Controls.Add(Me.maineme_chi_edu_colleges_val_label7)
-        Me.maineme_chi_edu_school_val_panel7.Controls.Add(Me.maineme_chi_edu_college_val_det_btn7)
-        Me.maineme_chi_edu_school_val_panel7.Controls.Add(Me.maineme_chi_edu_college_val_label7)
-        Me.maineme_chi_edu_school_val_panel7.Controls.Add(Me.maineme_chi_edu_high_val_det_btn7)
-        Me.maineme_chi_edu_school_val_panel7.Controls.Add(Me.maineme_chi_edu_high_val_label7)
-        Me.maineme_chi_edu_school_val_panel7.Controls.Add(Me.maineme_chi_edu_mid_val_det_btn7)
-        Me.maineme_chi_edu_school_val_panel7.Controls.Add(Me.maineme_chi_edu_mid_val_label7)
-        Me.maineme_chi_edu_school_val_panel7.Controls.Add(Me.maineme_chi_edu_ele_val_det_btn7)
-        Me.maineme_chi_edu_school_val_panel7.Controls.Add(Me.maineme_chi_edu_ele_val_label7)
-        Me.maineme_chi_edu_school_val_panel7.Controls.Add(Me.maineme_chi_edu_kind_val_det_btn7)
-        Me.maineme_chi_edu_school_val_panel7.Controls.Add(Me.maineme_chi_edu_kind_val_label7)
-        Me.maineme_chi_edu_school_val_panel7.Controls.Add(Me.maineme_chi_edu_school_val_label7)
-        Me.maineme_chi_edu_school_val_panel7.Controls.Add(Me.maineme_chi_edu_all_val_label7)
-        Me.maineme_chi_edu_school_val_panel7.Controls.Add(Me.maineme_chi_edu_ele_school_val7)
-        Me.maineme_chi_edu_school_val_panel7.Controls.Add(Me.maineme_chi_edu_high_school_val7)
-        Me.maineme_chi_edu_school_val_panel7.Controls.Add(Me.maineme_chi_edu_college_school_val7)
-        Me.maineme_chi_edu_school_val_panel7.Controls.Add(Me.maineme_chi_edu_school_test_val_btn7)
-        Me.maineme_chi_edu_school_val_panel7.Location = New System.Drawing.Point(3, 74)
-        Me.maineme_chi_edu_school_val_panel7.Name = "maineme_chi_edu_school_val_panel7"
-        Me.maineme_chi_edu_school_val_panel7.Size = New System.Drawing.Size(845, 46)
-        Me.maineme_chi_edu_school_val_panel7.TabIndex = 9
-        '
-        'maineme_chi_edu_mid_school_val7
-        '
-        Me.maineme_chi_edu_mid_school_val7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_7BindingSource, "mid_school_val", True))
-        Me.maineme_chi_edu_mid_school_val7.Location = New System.Drawing.Point(290, 19)
-        Me.maineme_chi_edu_mid_school_val7.Name = "maineme_chi_edu_mid_school_val7"
-        Me.maineme_chi_edu_mid_school_val7.Size = New System.Drawing.Size(58, 19)
-        Me.maineme_chi_edu_mid_school_val7.TabIndex = 0
-        '
-        'maineme_chi_edu_kind_school_val7
-        '
-        Me.maineme_chi_edu_kind_school_val7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_7BindingSource, "kind_school_val", True))
-        Me.maineme_chi_edu_kind_school_val7.Location = New System.Drawing.Point(70, 19)
-        Me.maineme_chi_edu_kind_school_val7.Name = "maineme_chi_edu_kind_school_val7"
-        Me.maineme_chi_edu_kind_school_val7.Size = New System.Drawing.Size(58, 19)
-        Me.maineme_chi_edu_kind_school_val7.TabIndex = 1
-        '
-        'maineme_chi_edu_colleges_val_label7
-        '
-        Me.maineme_chi_edu_colleges_val_label7.AutoSize = True
-        Me.maineme_chi_edu_colleges_val_label7.Location = New System.Drawing.Point(620, 3)
-        Me.maineme_chi_edu_colleges_val_label7.Name = "maineme_chi_edu_colleges_val_label7"
-        Me.maineme_chi_edu_colleges_val_label7.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_colleges_val_label7.TabIndex = 2
-        Me.maineme_chi_edu_colleges_val_label7.Text = "大学等"
-        '
-        'maineme_chi_edu_college_val_det_btn7
-        '
-        Me.maineme_chi_edu_college_val_det_btn7.Location = New System.Drawing.Point(570, 18)
-        Me.maineme_chi_edu_college_val_det_btn7.Name = "maineme_chi_edu_college_val_det_btn7"
-        Me.maineme_chi_edu_college_val_det_btn7.Size = New System.Drawing.Size(40, 21)
-        Me.maineme_chi_edu_college_val_det_btn7.TabIndex = 3
-        Me.maineme_chi_edu_college_val_det_btn7.Text = "詳細"
-        Me.maineme_chi_edu_college_val_det_btn7.UseVisualStyleBackColor = True
-        '
-        'maineme_chi_edu_college_val_label7
-        '
-        Me.maineme_chi_edu_college_val_label7.AutoSize = True
-        Me.maineme_chi_edu_college_val_label7.Location = New System.Drawing.Point(510, 3)
-        Me.maineme_chi_edu_college_val_label7.Name = "maineme_chi_edu_college_val_label7"
-        Me.maineme_chi_edu_college_val_label7.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_college_val_label7.TabIndex = 4
-        Me.maineme_chi_edu_college_val_label7.Text = "大学"
-        '
-        'maineme_chi_edu_high_val_det_btn7
-        '
-        Me.maineme_chi_edu_high_val_det_btn7.Location = New System.Drawing.Point(460, 18)
-        Me.maineme_chi_edu_high_val_det_btn7.Name = "maineme_chi_edu_high_val_det_btn7"
-        Me.maineme_chi_edu_high_val_det_btn7.Size = New System.Drawing.Size(40, 21)
-        Me.maineme_chi_edu_high_val_det_btn7.TabIndex = 5
-        Me.maineme_chi_edu_high_val_det_btn7.Text = "詳細"
-        Me.maineme_chi_edu_high_val_det_btn7.UseVisualStyleBackColor = True
-        '
-        'maineme_chi_edu_high_val_label7
-        '
-        Me.maineme_chi_edu_high_val_label7.AutoSize = True
-        Me.maineme_chi_edu_high_val_label7.Location = New System.Drawing.Point(400, 3)
-        Me.maineme_chi_edu_high_val_label7.Name = "maineme_chi_edu_high_val_label7"
-        Me.maineme_chi_edu_high_val_label7.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_high_val_label7.TabIndex = 6
-        Me.maineme_chi_edu_high_val_label7.Text = "高校"
-        '
-        'maineme_chi_edu_mid_val_det_btn7
-        '
-        Me.maineme_chi_edu_mid_val_det_btn7.Location = New System.Drawing.Point(350, 18)
-        Me.maineme_chi_edu_mid_val_det_btn7.Name = "maineme_chi_edu_mid_val_det_btn7"
-        Me.maineme_chi_edu_mid_val_det_btn7.Size = New System.Drawing.Size(40, 21)
-        Me.maineme_chi_edu_mid_val_det_btn7.TabIndex = 7
-        Me.maineme_chi_edu_mid_val_det_btn7.Text = "詳細"
-        Me.maineme_chi_edu_mid_val_det_btn7.UseVisualStyleBackColor = True
-        '
-        'maineme_chi_edu_mid_val_label7
-        '
-        Me.maineme_chi_edu_mid_val_label7.AutoSize = True
-        Me.maineme_chi_edu_mid_val_label7.Location = New System.Drawing.Point(290, 3)
-        Me.maineme_chi_edu_mid_val_label7.Name = "maineme_chi_edu_mid_val_label7"
-        Me.maineme_chi_edu_mid_val_label7.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_mid_val_label7.TabIndex = 8
-        Me.maineme_chi_edu_mid_val_label7.Text = "中学校"
-        '
-        'maineme_chi_edu_ele_val_det_btn7
-        '
-        Me.maineme_chi_edu_ele_val_det_btn7.Location = New System.Drawing.Point(240, 18)
-        Me.maineme_chi_edu_ele_val_det_btn7.Name = "maineme_chi_edu_ele_val_det_btn7"
-        Me.maineme_chi_edu_ele_val_det_btn7.Size = New System.Drawing.Size(40, 21)
-        Me.maineme_chi_edu_ele_val_det_btn7.TabIndex = 9
-        Me.maineme_chi_edu_ele_val_det_btn7.Text = "詳細"
-        Me.maineme_chi_edu_ele_val_det_btn7.UseVisualStyleBackColor = True
-        '
-        'maineme_chi_edu_ele_val_label7
-        '
-        Me.maineme_chi_edu_ele_val_label7.AutoSize = True
-        Me.maineme_chi_edu_ele_val_label7.Location = New System.Drawing.Point(180, 3)
-        Me.maineme_chi_edu_ele_val_label7.Name = "maineme_chi_edu_ele_val_label7"
-        Me.maineme_chi_edu_ele_val_label7.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_ele_val_label7.TabIndex = 10
-        Me.maineme_chi_edu_ele_val_label7.Text = "小学校"
-        '
-        'maineme_chi_edu_kind_val_det_btn7
-        '
-        Me.maineme_chi_edu_kind_val_det_btn7.Location = New System.Drawing.Point(130, 18)
-        Me.maineme_chi_edu_kind_val_det_btn7.Name = "maineme_chi_edu_kind_val_det_btn7"
-        Me.maineme_chi_edu_kind_val_det_btn7.Size = New System.Drawing.Size(40, 21)
-        Me.maineme_chi_edu_kind_val_det_btn7.TabIndex = 11
-        Me.maineme_chi_edu_kind_val_det_btn7.Text = "詳細"
-        Me.maineme_chi_edu_kind_val_det_btn7.UseVisualStyleBackColor = True
-        '
-        'maineme_chi_edu_kind_val_label7
-        '
-        Me.maineme_chi_edu_kind_val_label7.AutoSize = True
-        Me.maineme_chi_edu_kind_val_label7.Location = New System.Drawing.Point(70, 3)
-        Me.maineme_chi_edu_kind_val_label7.Name = "maineme_chi_edu_kind_val_label7"
-        Me.maineme_chi_edu_kind_val_label7.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_kind_val_label7.TabIndex = 12
-        Me.maineme_chi_edu_kind_val_label7.Text = "幼稚園"
-        '
-        'maineme_chi_edu_school_val_label7
-        '
-        Me.maineme_chi_edu_school_val_label7.AutoSize = True
-        Me.maineme_chi_edu_school_val_label7.Location = New System.Drawing.Point(5, 24)
-        Me.maineme_chi_edu_school_val_label7.Name = "maineme_chi_edu_school_val_label7"
-        Me.maineme_chi_edu_school_val_label7.Size = New System.Drawing.Size(60, 12)
-        Me.maineme_chi_edu_school_val_label7.TabIndex = 13
-        Me.maineme_chi_edu_school_val_label7.Text = "教育費"
-        '
-        'maineme_chi_edu_all_val_label7
-        '
-        Me.maineme_chi_edu_all_val_label7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_7BindingSource, "all_val", True))
-        Me.maineme_chi_edu_all_val_label7.Location = New System.Drawing.Point(3, 17)
-        Me.maineme_chi_edu_all_val_label7.Name = "maineme_chi_edu_all_val_label7"
-        Me.maineme_chi_edu_all_val_label7.Size = New System.Drawing.Size(80, 12)
-        Me.maineme_chi_edu_all_val_label7.TabIndex = 14
-        '
-        'maineme_chi_edu_ele_school_val7
-        '
-        Me.maineme_chi_edu_ele_school_val7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_7BindingSource, "ele_school_val", True))
-        Me.maineme_chi_edu_ele_school_val7.Location = New System.Drawing.Point(180, 19)
-        Me.maineme_chi_edu_ele_school_val7.Name = "maineme_chi_edu_ele_school_val7"
-        Me.maineme_chi_edu_ele_school_val7.Size = New System.Drawing.Size(58, 19)
-        Me.maineme_chi_edu_ele_school_val7.TabIndex = 15
-        '
-        'maineme_chi_edu_high_school_val7
-        '
-        Me.maineme_chi_edu_high_school_val7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_7BindingSource, "high_school_val", True))
-        Me.maineme_chi_edu_high_school_val7.Location = New System.Drawing.Point(400, 19)
-        Me.maineme_chi_edu_high_school_val7.Name = "maineme_chi_edu_high_school_val7"
-        Me.maineme_chi_edu_high_school_val7.Size = New System.Drawing.Size(58, 19)
-        Me.maineme_chi_edu_high_school_val7.TabIndex = 16
-        '
-        'maineme_chi_edu_college_school_val7
-        '
-        Me.maineme_chi_edu_college_school_val7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_7BindingSource, "univ_school_val", True))
-        Me.maineme_chi_edu_college_school_val7.Location = New System.Drawing.Point(510, 19)
-        Me.maineme_chi_edu_college_school_val7.Name = "maineme_chi_edu_college_school_val7"
-        Me.maineme_chi_edu_college_school_val7.Size = New System.Drawing.Size(58, 19)
-        Me.maineme_chi_edu_college_school_val7.TabIndex = 17
-        '
-        'maineme_chi_edu_school_test_val_btn7
-        '
-        Me.maineme_chi_edu_school_test_val_btn7.Location = New System.Drawing.Point(620, 17)
-        Me.maineme_chi_edu_school_test_val_btn7.Name = "maineme_chi_edu_school_test_val_btn7"
-        Me.maineme_chi_edu_school_test_val_btn7.Size = New System.Drawing.Size(100, 23)
-        Me.maineme_chi_edu_school_test_val_btn7.TabIndex = 18
-        Me.maineme_chi_edu_school_test_val_btn7.Text = "教育費参考資料"
-        Me.maineme_chi_edu_school_test_val_btn7.UseVisualStyleBackColor = True
-        '
-        'maineme_chi_edu_school_type_panel7
-        '
-        Me.maineme_chi_edu_school_type_panel7.Controls.Add(Me.maineme_chi_edu_area_mno7)
-        Me.maineme_chi_edu_school_type_panel7.Controls.Add(Me.maineme_chi_edu_area_label7)
-        Me.maineme_chi_edu_school_type_panel7.Controls.Add(Me.maineme_chi_edu_study_mno7)
-        Me.maineme_chi_edu_school_type_panel7.Controls.Add(Me.maineme_chi_edu_colleges_label7)
-        Me.maineme_chi_edu_school_type_panel7.Controls.Add(Me.maineme_chi_edu_college_mno7)
-        Me.maineme_chi_edu_school_type_panel7.Controls.Add(Me.maineme_chi_edu_high_school_mno7)
-        Me.maineme_chi_edu_school_type_panel7.Controls.Add(Me.maineme_chi_edu_mid_school_mno7)
-        Me.maineme_chi_edu_school_type_panel7.Controls.Add(Me.maineme_chi_edu_ele_school_mno7)
-        Me.maineme_chi_edu_school_type_panel7.Controls.Add(Me.maineme_chi_edu_kind_school_mno7)
-        Me.maineme_chi_edu_school_type_panel7.Controls.Add(Me.maineme_chi_edu_school_type_label7)
-        Me.maineme_chi_edu_school_type_panel7.Controls.Add(Me.maineme_chi_edu_college_label7)
-        Me.maineme_chi_edu_school_type_panel7.Controls.Add(Me.maineme_chi_edu_high_school_label7)
-        Me.maineme_chi_edu_school_type_panel7.Controls.Add(Me.maineme_chi_edu_mid_school_label7)
-        Me.maineme_chi_edu_school_type_panel7.Controls.Add(Me.maineme_chi_edu_ele_school_label7)
-        Me.maineme_chi_edu_school_type_panel7.Controls.Add(Me.maineme_chi_edu_kind_school_label7)
-        Me.maineme_chi_edu_school_type_panel7.Location = New System.Drawing.Point(3, 26)
-        Me.maineme_chi_edu_school_type_panel7.Name = "maineme_chi_edu_school_type_panel7"
-        Me.maineme_chi_edu_school_type_panel7.Size = New System.Drawing.Size(947, 46)
-        Me.maineme_chi_edu_school_type_panel7.TabIndex = 10
-        '
-        'maineme_chi_edu_area_mno7
-        '
-        Me.maineme_chi_edu_area_mno7.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_7BindingSource, "area_mno", True))
-        Me.maineme_chi_edu_area_mno7.DataSource = Me.Areamst61BindingSource
-        Me.maineme_chi_edu_area_mno7.DisplayMember = "area_name"
-        Me.maineme_chi_edu_area_mno7.FormattingEnabled = True
-        Me.maineme_chi_edu_area_mno7.Location = New System.Drawing.Point(730, 19)
-        Me.maineme_chi_edu_area_mno7.Name = "maineme_chi_edu_area_mno7"
-        Me.maineme_chi_edu_area_mno7.Size = New System.Drawing.Size(100, 20)
-        Me.maineme_chi_edu_area_mno7.TabIndex = 0
-        '
-        'maineme_chi_edu_area_label7
-        '
-        Me.maineme_chi_edu_area_label7.AutoSize = True
-        Me.maineme_chi_edu_area_label7.Location = New System.Drawing.Point(730, 3)
-        Me.maineme_chi_edu_area_label7.Name = "maineme_chi_edu_area_label7"
-        Me.maineme_chi_edu_area_label7.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_area_label7.TabIndex = 1
-        Me.maineme_chi_edu_area_label7.Text = "住まい"
-        '
-        'maineme_chi_edu_study_mno7
-        '
-        Me.maineme_chi_edu_study_mno7.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_7BindingSource, "study_mno", True))
-        Me.maineme_chi_edu_study_mno7.DataSource = Me.Studymst61BindingSource
-        Me.maineme_chi_edu_study_mno7.DisplayMember = "study_name"
-        Me.maineme_chi_edu_study_mno7.FormattingEnabled = True
-        Me.maineme_chi_edu_study_mno7.Location = New System.Drawing.Point(620, 19)
-        Me.maineme_chi_edu_study_mno7.Name = "maineme_chi_edu_study_mno7"
-        Me.maineme_chi_edu_study_mno7.Size = New System.Drawing.Size(100, 20)
-        Me.maineme_chi_edu_study_mno7.TabIndex = 2
-        '
-        'maineme_chi_edu_colleges_label7
-        '
-        Me.maineme_chi_edu_colleges_label7.AutoSize = True
-        Me.maineme_chi_edu_colleges_label7.Location = New System.Drawing.Point(620, 3)
-        Me.maineme_chi_edu_colleges_label7.Name = "maineme_chi_edu_colleges_label7"
-        Me.maineme_chi_edu_colleges_label7.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_colleges_label7.TabIndex = 3
-        Me.maineme_chi_edu_colleges_label7.Text = "学部"
-        '
-        'maineme_chi_edu_college_mno7
-        '
-        Me.maineme_chi_edu_college_mno7.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_7BindingSource, "collenge_mno", True))
-        Me.maineme_chi_edu_college_mno7.DataSource = Me.Collengemst61BindingSource
-        Me.maineme_chi_edu_college_mno7.DisplayMember = "collenge_name"
-        Me.maineme_chi_edu_college_mno7.FormattingEnabled = True
-        Me.maineme_chi_edu_college_mno7.Location = New System.Drawing.Point(510, 19)
-        Me.maineme_chi_edu_college_mno7.Name = "maineme_chi_edu_college_mno7"
-        Me.maineme_chi_edu_college_mno7.Size = New System.Drawing.Size(100, 20)
-        Me.maineme_chi_edu_college_mno7.TabIndex = 4
-        '
-        'maineme_chi_edu_high_school_mno7
-        '
-        Me.maineme_chi_edu_high_school_mno7.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_7BindingSource, "high_school_mno", True))
-        Me.maineme_chi_edu_high_school_mno7.DataSource = Me.Schoolmstme6BindingSource
-        Me.maineme_chi_edu_high_school_mno7.DisplayMember = "school_name"
-        Me.maineme_chi_edu_high_school_mno7.FormattingEnabled = True
-        Me.maineme_chi_edu_high_school_mno7.Location = New System.Drawing.Point(400, 19)
-        Me.maineme_chi_edu_high_school_mno7.Name = "maineme_chi_edu_high_school_mno7"
-        Me.maineme_chi_edu_high_school_mno7.Size = New System.Drawing.Size(100, 20)
-        Me.maineme_chi_edu_high_school_mno7.TabIndex = 5
-        '
-        'maineme_chi_edu_mid_school_mno7
-        '
-        Me.maineme_chi_edu_mid_school_mno7.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_7BindingSource, "mid_school_mno", True))
-        Me.maineme_chi_edu_mid_school_mno7.DataSource = Me.Schoolmstme61BindingSource
-        Me.maineme_chi_edu_mid_school_mno7.DisplayMember = "school_name"
-        Me.maineme_chi_edu_mid_school_mno7.FormattingEnabled = True
-        Me.maineme_chi_edu_mid_school_mno7.Location = New System.Drawing.Point(290, 19)
-        Me.maineme_chi_edu_mid_school_mno7.Name = "maineme_chi_edu_mid_school_mno7"
-        Me.maineme_chi_edu_mid_school_mno7.Size = New System.Drawing.Size(100, 20)
-        Me.maineme_chi_edu_mid_school_mno7.TabIndex = 6
-        '
-        'maineme_chi_edu_ele_school_mno7
-        '
-        Me.maineme_chi_edu_ele_school_mno7.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_7BindingSource, "ele_school_mno", True))
-        Me.maineme_chi_edu_ele_school_mno7.DataSource = Me.Schoolmstme62BindingSource
-        Me.maineme_chi_edu_ele_school_mno7.DisplayMember = "school_name"
-        Me.maineme_chi_edu_ele_school_mno7.FormattingEnabled = True
-        Me.maineme_chi_edu_ele_school_mno7.Location = New System.Drawing.Point(180, 19)
-        Me.maineme_chi_edu_ele_school_mno7.Name = "maineme_chi_edu_ele_school_mno7"
-        Me.maineme_chi_edu_ele_school_mno7.Size = New System.Drawing.Size(100, 20)
-        Me.maineme_chi_edu_ele_school_mno7.TabIndex = 7
-        '
-        'maineme_chi_edu_kind_school_mno7
-        '
-        Me.maineme_chi_edu_kind_school_mno7.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_7BindingSource, "kind_school_mno", True))
-        Me.maineme_chi_edu_kind_school_mno7.DataSource = Me.Schoolmstme63BindingSource
-        Me.maineme_chi_edu_kind_school_mno7.DisplayMember = "school_name"
-        Me.maineme_chi_edu_kind_school_mno7.FormattingEnabled = True
-        Me.maineme_chi_edu_kind_school_mno7.Location = New System.Drawing.Point(70, 19)
-        Me.maineme_chi_edu_kind_school_mno7.Name = "maineme_chi_edu_kind_school_mno7"
-        Me.maineme_chi_edu_kind_school_mno7.Size = New System.Drawing.Size(100, 20)
-        Me.maineme_chi_edu_kind_school_mno7.TabIndex = 8
-        '
-        'maineme_chi_edu_school_type_label7
-        '
-        Me.maineme_chi_edu_school_type_label7.AutoSize = True
-        Me.maineme_chi_edu_school_type_label7.Location = New System.Drawing.Point(5, 24)
-        Me.maineme_chi_edu_school_type_label7.Name = "maineme_chi_edu_school_type_label7"
-        Me.maineme_chi_edu_school_type_label7.Size = New System.Drawing.Size(60, 12)
-        Me.maineme_chi_edu_school_type_label7.TabIndex = 9
-        Me.maineme_chi_edu_school_type_label7.Text = "学校種別"
-        '
-        'maineme_chi_edu_college_label7
-        '
-        Me.maineme_chi_edu_college_label7.AutoSize = True
-        Me.maineme_chi_edu_college_label7.Location = New System.Drawing.Point(510, 3)
-        Me.maineme_chi_edu_college_label7.Name = "maineme_chi_edu_college_label7"
-        Me.maineme_chi_edu_college_label7.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_college_label7.TabIndex = 10
-        Me.maineme_chi_edu_college_label7.Text = "大学"
-        '
-        'maineme_chi_edu_high_school_label7
-        '
-        Me.maineme_chi_edu_high_school_label7.AutoSize = True
-        Me.maineme_chi_edu_high_school_label7.Location = New System.Drawing.Point(400, 3)
-        Me.maineme_chi_edu_high_school_label7.Name = "maineme_chi_edu_high_school_label7"
-        Me.maineme_chi_edu_high_school_label7.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_high_school_label7.TabIndex = 11
-        Me.maineme_chi_edu_high_school_label7.Text = "高校"
-        '
-        'maineme_chi_edu_mid_school_label7
-        '
-        Me.maineme_chi_edu_mid_school_label7.AutoSize = True
-        Me.maineme_chi_edu_mid_school_label7.Location = New System.Drawing.Point(290, 3)
-        Me.maineme_chi_edu_mid_school_label7.Name = "maineme_chi_edu_mid_school_label7"
-        Me.maineme_chi_edu_mid_school_label7.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_mid_school_label7.TabIndex = 12
-        Me.maineme_chi_edu_mid_school_label7.Text = "中学校"
-        '
-        'maineme_chi_edu_ele_school_label7
-        '
-        Me.maineme_chi_edu_ele_school_label7.AutoSize = True
-        Me.maineme_chi_edu_ele_school_label7.Location = New System.Drawing.Point(180, 3)
-        Me.maineme_chi_edu_ele_school_label7.Name = "maineme_chi_edu_ele_school_label7"
-        Me.maineme_chi_edu_ele_school_label7.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_ele_school_label7.TabIndex = 13
-        Me.maineme_chi_edu_ele_school_label7.Text = "小学校"
-        '
-        'maineme_chi_edu_kind_school_label7
-        '
-        Me.maineme_chi_edu_kind_school_label7.AutoSize = True
-        Me.maineme_chi_edu_kind_school_label7.Location = New System.Drawing.Point(70, 3)
-        Me.maineme_chi_edu_kind_school_label7.Name = "maineme_chi_edu_kind_school_label7"
-        Me.maineme_chi_edu_kind_school_label7.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_kind_school_label7.TabIndex = 14
-        Me.maineme_chi_edu_kind_school_label7.Text = "幼稚園"
-        '
-        'maineme_chi_edu_all_val_panel7
-        '
-        Me.maineme_chi_edu_all_val_panel7.Controls.Add(Me.maineme_chi_edu_all_vals_label7)
-        Me.maineme_chi_edu_all_val_panel7.Controls.Add(Me.maineme_chi_edu_all_upval_label7)
-        Me.maineme_chi_edu_all_val_panel7.Location = New System.Drawing.Point(851, 74)
-        Me.maineme_chi_edu_all_val_panel7.Name = "maineme_chi_edu_all_val_panel7"
-        Me.maineme_chi_edu_all_val_panel7.Size = New System.Drawing.Size(97, 46)
-        Me.maineme_chi_edu_all_val_panel7.TabIndex = 11
-        '
-        'maineme_chi_edu_all_vals_label7
-        '
-        Me.maineme_chi_edu_all_vals_label7.AutoSize = True
-        Me.maineme_chi_edu_all_vals_label7.Location = New System.Drawing.Point(3, 3)
-        Me.maineme_chi_edu_all_vals_label7.Name = "maineme_chi_edu_all_vals_label7"
-        Me.maineme_chi_edu_all_vals_label7.Size = New System.Drawing.Size(60, 12)
-        Me.maineme_chi_edu_all_vals_label7.TabIndex = 0
-        Me.maineme_chi_edu_all_vals_label7.Text = "合計金額"
-        '
-        'maineme_chi_edu_all_upval_label7
-        '
-        Me.maineme_chi_edu_all_upval_label7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_7BindingSource, "upall_val", True))
-        Me.maineme_chi_edu_all_upval_label7.Location = New System.Drawing.Point(3, 30)
-        Me.maineme_chi_edu_all_upval_label7.Name = "maineme_chi_edu_all_upval_label7"
-        Me.maineme_chi_edu_all_upval_label7.Size = New System.Drawing.Size(80, 12)
-        Me.maineme_chi_edu_all_upval_label7.TabIndex = 1
-        '
-        'maineme_chi_edu6
-        '
-        Me.maineme_chi_edu6.Controls.Add(Me.maineme_chi_edu_grade_label6)
-        Me.maineme_chi_edu6.Controls.Add(Me.maineme_chi_edu_year_label6)
-        Me.maineme_chi_edu6.Controls.Add(Me.maineme_chi_edu_year_text6)
-        Me.maineme_chi_edu6.Controls.Add(Me.maineme_chi_edu_status_label6)
-        Me.maineme_chi_edu6.Controls.Add(Me.maineme_chi_edu_status_combo6)
-        Me.maineme_chi_edu6.Controls.Add(Me.maineme_chi_edu_fs_age_label6)
-        Me.maineme_chi_edu6.Controls.Add(Me.maineme_chi_edu_age_label6)
-        Me.maineme_chi_edu6.Controls.Add(Me.maineme_chi_edu_fsno_label6)
-        Me.maineme_chi_edu6.Controls.Add(Me.maineme_chi_edu_fsno_text6)
-        Me.maineme_chi_edu6.Controls.Add(Me.maineme_chi_edu_school_val_panel6)
-        Me.maineme_chi_edu6.Controls.Add(Me.maineme_chi_edu_school_type_panel6)
-        Me.maineme_chi_edu6.Controls.Add(Me.maineme_chi_edu_all_val_panel6)
-        Me.maineme_chi_edu6.Location = New System.Drawing.Point(6, 294)
-        Me.maineme_chi_edu6.Name = "maineme_chi_edu6"
-        Me.maineme_chi_edu6.Size = New System.Drawing.Size(957, 124)
-        Me.maineme_chi_edu6.TabIndex = 4
-        '
-        'maineme_chi_edu_grade_label6
-        '
-        Me.maineme_chi_edu_grade_label6.AutoSize = True
-        Me.maineme_chi_edu_grade_label6.Location = New System.Drawing.Point(413, 8)
-        Me.maineme_chi_edu_grade_label6.Name = "maineme_chi_edu_grade_label6"
-        Me.maineme_chi_edu_grade_label6.Size = New System.Drawing.Size(30, 12)
-        Me.maineme_chi_edu_grade_label6.TabIndex = 0
-        Me.maineme_chi_edu_grade_label6.Text = "年生"
-        '
-        'maineme_chi_edu_year_label6
-        '
-        Me.maineme_chi_edu_year_label6.AutoSize = True
-        Me.maineme_chi_edu_year_label6.Location = New System.Drawing.Point(351, 8)
-        Me.maineme_chi_edu_year_label6.Name = "maineme_chi_edu_year_label6"
-        Me.maineme_chi_edu_year_label6.Size = New System.Drawing.Size(30, 12)
-        Me.maineme_chi_edu_year_label6.TabIndex = 1
-        Me.maineme_chi_edu_year_label6.Text = "学年"
-        '
-        'maineme_chi_edu_year_text6
-        '
-        Me.maineme_chi_edu_year_text6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_6BindingSource, "sch_status_grade", True))
-        Me.maineme_chi_edu_year_text6.Location = New System.Drawing.Point(387, 8)
-        Me.maineme_chi_edu_year_text6.Name = "maineme_chi_edu_year_text6"
-        Me.maineme_chi_edu_year_text6.Size = New System.Drawing.Size(20, 12)
-        Me.maineme_chi_edu_year_text6.TabIndex = 2
-        '
-        'maineme_chi_edu_status_label6
-        '
-        Me.maineme_chi_edu_status_label6.AutoSize = True
-        Me.maineme_chi_edu_status_label6.Location = New System.Drawing.Point(229, 8)
-        Me.maineme_chi_edu_status_label6.Name = "maineme_chi_edu_status_label6"
-        Me.maineme_chi_edu_status_label6.Size = New System.Drawing.Size(50, 12)
-        Me.maineme_chi_edu_status_label6.TabIndex = 3
-        Me.maineme_chi_edu_status_label6.Text = "就学状況"
-        '
-        'maineme_chi_edu_status_combo6
-        '
-        Me.maineme_chi_edu_status_combo6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_6BindingSource, "sch_status_mno", True))
-        Me.maineme_chi_edu_status_combo6.Location = New System.Drawing.Point(285, 8)
-        Me.maineme_chi_edu_status_combo6.Name = "maineme_chi_edu_status_combo6"
-        Me.maineme_chi_edu_status_combo6.Size = New System.Drawing.Size(60, 12)
-        Me.maineme_chi_edu_status_combo6.TabIndex = 4
-        '
-        'maineme_chi_edu_fs_age_label6
-        '
-        Me.maineme_chi_edu_fs_age_label6.AutoSize = True
-        Me.maineme_chi_edu_fs_age_label6.Location = New System.Drawing.Point(183, 8)
-        Me.maineme_chi_edu_fs_age_label6.Name = "maineme_chi_edu_fs_age_label6"
-        Me.maineme_chi_edu_fs_age_label6.Size = New System.Drawing.Size(40, 12)
-        Me.maineme_chi_edu_fs_age_label6.TabIndex = 5
-        '
-        'maineme_chi_edu_age_label6
-        '
-        Me.maineme_chi_edu_age_label6.AutoSize = True
-        Me.maineme_chi_edu_age_label6.Location = New System.Drawing.Point(147, 8)
-        Me.maineme_chi_edu_age_label6.Name = "maineme_chi_edu_age_label6"
-        Me.maineme_chi_edu_age_label6.Size = New System.Drawing.Size(30, 12)
-        Me.maineme_chi_edu_age_label6.TabIndex = 6
-        Me.maineme_chi_edu_age_label6.Text = "年齢"
-        '
-        'maineme_chi_edu_fsno_label6
-        '
-        Me.maineme_chi_edu_fsno_label6.AutoSize = True
-        Me.maineme_chi_edu_fsno_label6.Location = New System.Drawing.Point(5, 8)
-        Me.maineme_chi_edu_fsno_label6.Name = "maineme_chi_edu_fsno_label6"
-        Me.maineme_chi_edu_fsno_label6.Size = New System.Drawing.Size(40, 12)
-        Me.maineme_chi_edu_fsno_label6.TabIndex = 7
-        Me.maineme_chi_edu_fsno_label6.Text = "お子様"
-        '
-        'maineme_chi_edu_fsno_text6
-        '
-        Me.maineme_chi_edu_fsno_text6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_6BindingSource, "child_edu_fs_no", True))
-        Me.maineme_chi_edu_fsno_text6.Location = New System.Drawing.Point(51, 8)
-        Me.maineme_chi_edu_fsno_text6.Name = "maineme_chi_edu_fsno_text6"
-        Me.maineme_chi_edu_fsno_text6.Size = New System.Drawing.Size(90, 12)
-        Me.maineme_chi_edu_fsno_text6.TabIndex = 8
-        '
-        'maineme_chi_edu_school_val_panel6
-        '
-        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_mid_school_val6)
-        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_kind_school_val6)
-        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_colleges_val_label6)
-        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_college_val_det_btn6)
-        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_college_val_label6)
-        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_high_val_det_btn6)
-        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_high_val_label6)
-        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_mid_val_det_btn6)
-        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_mid_val_label6)
-        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_ele_val_det_btn6)
-        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_ele_val_label6)
-        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_kind_val_det_btn6)
-        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_kind_val_label6)
-        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_school_val_label6)
-        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_all_val_label6)
-        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_ele_school_val6)
-        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_high_school_val6)
-        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_college_school_val6)
-        Me.maineme_chi_edu_school_val_panel6.Controls.Add(Me.maineme_chi_edu_school_test_val_btn6)
-        Me.maineme_chi_edu_school_val_panel6.Location = New System.Drawing.Point(3, 74)
-        Me.maineme_chi_edu_school_val_panel6.Name = "maineme_chi_edu_school_val_panel6"
-        Me.maineme_chi_edu_school_val_panel6.Size = New System.Drawing.Size(845, 46)
-        Me.maineme_chi_edu_school_val_panel6.TabIndex = 9
-        '
-        'maineme_chi_edu_mid_school_val6
-        '
-        Me.maineme_chi_edu_mid_school_val6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_6BindingSource, "mid_school_val", True))
-        Me.maineme_chi_edu_mid_school_val6.Location = New System.Drawing.Point(290, 19)
-        Me.maineme_chi_edu_mid_school_val6.Name = "maineme_chi_edu_mid_school_val6"
-        Me.maineme_chi_edu_mid_school_val6.Size = New System.Drawing.Size(58, 19)
-        Me.maineme_chi_edu_mid_school_val6.TabIndex = 0
-        '
-        'maineme_chi_edu_kind_school_val6
-        '
-        Me.maineme_chi_edu_kind_school_val6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_6BindingSource, "kind_school_val", True))
-        Me.maineme_chi_edu_kind_school_val6.Location = New System.Drawing.Point(70, 19)
-        Me.maineme_chi_edu_kind_school_val6.Name = "maineme_chi_edu_kind_school_val6"
-        Me.maineme_chi_edu_kind_school_val6.Size = New System.Drawing.Size(58, 19)
-        Me.maineme_chi_edu_kind_school_val6.TabIndex = 1
-        '
-        'maineme_chi_edu_colleges_val_label6
-        '
-        Me.maineme_chi_edu_colleges_val_label6.AutoSize = True
-        Me.maineme_chi_edu_colleges_val_label6.Location = New System.Drawing.Point(620, 3)
-        Me.maineme_chi_edu_colleges_val_label6.Name = "maineme_chi_edu_colleges_val_label6"
-        Me.maineme_chi_edu_colleges_val_label6.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_colleges_val_label6.TabIndex = 2
-        Me.maineme_chi_edu_colleges_val_label6.Text = "大学等"
-        '
-        'maineme_chi_edu_college_val_det_btn6
-        '
-        Me.maineme_chi_edu_college_val_det_btn6.Location = New System.Drawing.Point(570, 18)
-        Me.maineme_chi_edu_college_val_det_btn6.Name = "maineme_chi_edu_college_val_det_btn6"
-        Me.maineme_chi_edu_college_val_det_btn6.Size = New System.Drawing.Size(40, 21)
-        Me.maineme_chi_edu_college_val_det_btn6.TabIndex = 3
-        Me.maineme_chi_edu_college_val_det_btn6.Text = "詳細"
-        Me.maineme_chi_edu_college_val_det_btn6.UseVisualStyleBackColor = True
-        '
-        'maineme_chi_edu_college_val_label6
-        '
-        Me.maineme_chi_edu_college_val_label6.AutoSize = True
-        Me.maineme_chi_edu_college_val_label6.Location = New System.Drawing.Point(510, 3)
-        Me.maineme_chi_edu_college_val_label6.Name = "maineme_chi_edu_college_val_label6"
-        Me.maineme_chi_edu_college_val_label6.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_college_val_label6.TabIndex = 4
-        Me.maineme_chi_edu_college_val_label6.Text = "大学"
-        '
-        'maineme_chi_edu_high_val_det_btn6
-        '
-        Me.maineme_chi_edu_high_val_det_btn6.Location = New System.Drawing.Point(460, 18)
-        Me.maineme_chi_edu_high_val_det_btn6.Name = "maineme_chi_edu_high_val_det_btn6"
-        Me.maineme_chi_edu_high_val_det_btn6.Size = New System.Drawing.Size(40, 21)
-        Me.maineme_chi_edu_high_val_det_btn6.TabIndex = 5
-        Me.maineme_chi_edu_high_val_det_btn6.Text = "詳細"
-        Me.maineme_chi_edu_high_val_det_btn6.UseVisualStyleBackColor = True
-        '
-        'maineme_chi_edu_high_val_label6
-        '
-        Me.maineme_chi_edu_high_val_label6.AutoSize = True
-        Me.maineme_chi_edu_high_val_label6.Location = New System.Drawing.Point(400, 3)
-        Me.maineme_chi_edu_high_val_label6.Name = "maineme_chi_edu_high_val_label6"
-        Me.maineme_chi_edu_high_val_label6.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_high_val_label6.TabIndex = 6
-        Me.maineme_chi_edu_high_val_label6.Text = "高校"
-        '
-        'maineme_chi_edu_mid_val_det_btn6
-        '
-        Me.maineme_chi_edu_mid_val_det_btn6.Location = New System.Drawing.Point(350, 18)
-        Me.maineme_chi_edu_mid_val_det_btn6.Name = "maineme_chi_edu_mid_val_det_btn6"
-        Me.maineme_chi_edu_mid_val_det_btn6.Size = New System.Drawing.Size(40, 21)
-        Me.maineme_chi_edu_mid_val_det_btn6.TabIndex = 7
-        Me.maineme_chi_edu_mid_val_det_btn6.Text = "詳細"
-        Me.maineme_chi_edu_mid_val_det_btn6.UseVisualStyleBackColor = True
-        '
-        'maineme_chi_edu_mid_val_label6
-        '
-        Me.maineme_chi_edu_mid_val_label6.AutoSize = True
-        Me.maineme_chi_edu_mid_val_label6.Location = New System.Drawing.Point(290, 3)
-        Me.maineme_chi_edu_mid_val_label6.Name = "maineme_chi_edu_mid_val_label6"
-        Me.maineme_chi_edu_mid_val_label6.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_mid_val_label6.TabIndex = 8
-        Me.maineme_chi_edu_mid_val_label6.Text = "中学校"
-        '
-        'maineme_chi_edu_ele_val_det_btn6
-        '
-        Me.maineme_chi_edu_ele_val_det_btn6.Location = New System.Drawing.Point(240, 18)
-        Me.maineme_chi_edu_ele_val_det_btn6.Name = "maineme_chi_edu_ele_val_det_btn6"
-        Me.maineme_chi_edu_ele_val_det_btn6.Size = New System.Drawing.Size(40, 21)
-        Me.maineme_chi_edu_ele_val_det_btn6.TabIndex = 9
-        Me.maineme_chi_edu_ele_val_det_btn6.Text = "詳細"
-        Me.maineme_chi_edu_ele_val_det_btn6.UseVisualStyleBackColor = True
-        '
-        'maineme_chi_edu_ele_val_label6
-        '
-        Me.maineme_chi_edu_ele_val_label6.AutoSize = True
-        Me.maineme_chi_edu_ele_val_label6.Location = New System.Drawing.Point(180, 3)
-        Me.maineme_chi_edu_ele_val_label6.Name = "maineme_chi_edu_ele_val_label6"
-        Me.maineme_chi_edu_ele_val_label6.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_ele_val_label6.TabIndex = 10
-        Me.maineme_chi_edu_ele_val_label6.Text = "小学校"
-        '
-        'maineme_chi_edu_kind_val_det_btn6
-        '
-        Me.maineme_chi_edu_kind_val_det_btn6.Location = New System.Drawing.Point(130, 18)
-        Me.maineme_chi_edu_kind_val_det_btn6.Name = "maineme_chi_edu_kind_val_det_btn6"
-        Me.maineme_chi_edu_kind_val_det_btn6.Size = New System.Drawing.Size(40, 21)
-        Me.maineme_chi_edu_kind_val_det_btn6.TabIndex = 11
-        Me.maineme_chi_edu_kind_val_det_btn6.Text = "詳細"
-        Me.maineme_chi_edu_kind_val_det_btn6.UseVisualStyleBackColor = True
-        '
-        'maineme_chi_edu_kind_val_label6
-        '
-        Me.maineme_chi_edu_kind_val_label6.AutoSize = True
-        Me.maineme_chi_edu_kind_val_label6.Location = New System.Drawing.Point(70, 3)
-        Me.maineme_chi_edu_kind_val_label6.Name = "maineme_chi_edu_kind_val_label6"
-        Me.maineme_chi_edu_kind_val_label6.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_kind_val_label6.TabIndex = 12
-        Me.maineme_chi_edu_kind_val_label6.Text = "幼稚園"
-        '
-        'maineme_chi_edu_school_val_label6
-        '
-        Me.maineme_chi_edu_school_val_label6.AutoSize = True
-        Me.maineme_chi_edu_school_val_label6.Location = New System.Drawing.Point(5, 24)
-        Me.maineme_chi_edu_school_val_label6.Name = "maineme_chi_edu_school_val_label6"
-        Me.maineme_chi_edu_school_val_label6.Size = New System.Drawing.Size(60, 12)
-        Me.maineme_chi_edu_school_val_label6.TabIndex = 13
-        Me.maineme_chi_edu_school_val_label6.Text = "教育費"
-        '
-        'maineme_chi_edu_all_val_label6
-        '
-        Me.maineme_chi_edu_all_val_label6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_6BindingSource, "all_val", True))
-        Me.maineme_chi_edu_all_val_label6.Location = New System.Drawing.Point(3, 17)
-        Me.maineme_chi_edu_all_val_label6.Name = "maineme_chi_edu_all_val_label6"
-        Me.maineme_chi_edu_all_val_label6.Size = New System.Drawing.Size(80, 12)
-        Me.maineme_chi_edu_all_val_label6.TabIndex = 14
-        '
-        'maineme_chi_edu_ele_school_val6
-        '
-        Me.maineme_chi_edu_ele_school_val6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_6BindingSource, "ele_school_val", True))
-        Me.maineme_chi_edu_ele_school_val6.Location = New System.Drawing.Point(180, 19)
-        Me.maineme_chi_edu_ele_school_val6.Name = "maineme_chi_edu_ele_school_val6"
-        Me.maineme_chi_edu_ele_school_val6.Size = New System.Drawing.Size(58, 19)
-        Me.maineme_chi_edu_ele_school_val6.TabIndex = 15
-        '
-        'maineme_chi_edu_high_school_val6
-        '
-        Me.maineme_chi_edu_high_school_val6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_6BindingSource, "high_school_val", True))
-        Me.maineme_chi_edu_high_school_val6.Location = New System.Drawing.Point(400, 19)
-        Me.maineme_chi_edu_high_school_val6.Name = "maineme_chi_edu_high_school_val6"
-        Me.maineme_chi_edu_high_school_val6.Size = New System.Drawing.Size(58, 19)
-        Me.maineme_chi_edu_high_school_val6.TabIndex = 16
-        '
-        'maineme_chi_edu_college_school_val6
-        '
-        Me.maineme_chi_edu_college_school_val6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_6BindingSource, "univ_school_val", True))
-        Me.maineme_chi_edu_college_school_val6.Location = New System.Drawing.Point(510, 19)
-        Me.maineme_chi_edu_college_school_val6.Name = "maineme_chi_edu_college_school_val6"
-        Me.maineme_chi_edu_college_school_val6.Size = New System.Drawing.Size(58, 19)
-        Me.maineme_chi_edu_college_school_val6.TabIndex = 17
-        '
-        'maineme_chi_edu_school_test_val_btn6
-        '
-        Me.maineme_chi_edu_school_test_val_btn6.Location = New System.Drawing.Point(620, 17)
-        Me.maineme_chi_edu_school_test_val_btn6.Name = "maineme_chi_edu_school_test_val_btn6"
-        Me.maineme_chi_edu_school_test_val_btn6.Size = New System.Drawing.Size(100, 23)
-        Me.maineme_chi_edu_school_test_val_btn6.TabIndex = 18
-        Me.maineme_chi_edu_school_test_val_btn6.Text = "教育費参考資料"
-        Me.maineme_chi_edu_school_test_val_btn6.UseVisualStyleBackColor = True
-        '
-        'maineme_chi_edu_school_type_panel6
-        '
-        Me.maineme_chi_edu_school_type_panel6.Controls.Add(Me.maineme_chi_edu_area_mno6)
-        Me.maineme_chi_edu_school_type_panel6.Controls.Add(Me.maineme_chi_edu_area_label6)
-        Me.maineme_chi_edu_school_type_panel6.Controls.Add(Me.maineme_chi_edu_study_mno6)
-        Me.maineme_chi_edu_school_type_panel6.Controls.Add(Me.maineme_chi_edu_colleges_label6)
-        Me.maineme_chi_edu_school_type_panel6.Controls.Add(Me.maineme_chi_edu_college_mno6)
-        Me.maineme_chi_edu_school_type_panel6.Controls.Add(Me.maineme_chi_edu_high_school_mno6)
-        Me.maineme_chi_edu_school_type_panel6.Controls.Add(Me.maineme_chi_edu_mid_school_mno6)
-        Me.maineme_chi_edu_school_type_panel6.Controls.Add(Me.maineme_chi_edu_ele_school_mno6)
-        Me.maineme_chi_edu_school_type_panel6.Controls.Add(Me.maineme_chi_edu_kind_school_mno6)
-        Me.maineme_chi_edu_school_type_panel6.Controls.Add(Me.maineme_chi_edu_school_type_label6)
-        Me.maineme_chi_edu_school_type_panel6.Controls.Add(Me.maineme_chi_edu_college_label6)
-        Me.maineme_chi_edu_school_type_panel6.Controls.Add(Me.maineme_chi_edu_high_school_label6)
-        Me.maineme_chi_edu_school_type_panel6.Controls.Add(Me.maineme_chi_edu_mid_school_label6)
-        Me.maineme_chi_edu_school_type_panel6.Controls.Add(Me.maineme_chi_edu_ele_school_label6)
-        Me.maineme_chi_edu_school_type_panel6.Controls.Add(Me.maineme_chi_edu_kind_school_label6)
-        Me.maineme_chi_edu_school_type_panel6.Location = New System.Drawing.Point(3, 26)
-        Me.maineme_chi_edu_school_type_panel6.Name = "maineme_chi_edu_school_type_panel6"
-        Me.maineme_chi_edu_school_type_panel6.Size = New System.Drawing.Size(947, 46)
-        Me.maineme_chi_edu_school_type_panel6.TabIndex = 10
-        '
-        'maineme_chi_edu_area_mno6
-        '
-        Me.maineme_chi_edu_area_mno6.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_6BindingSource, "area_mno", True))
-        Me.maineme_chi_edu_area_mno6.DataSource = Me.Areamst51BindingSource
-        Me.maineme_chi_edu_area_mno6.DisplayMember = "area_name"
-        Me.maineme_chi_edu_area_mno6.FormattingEnabled = True
-        Me.maineme_chi_edu_area_mno6.Location = New System.Drawing.Point(730, 19)
-        Me.maineme_chi_edu_area_mno6.Name = "maineme_chi_edu_area_mno6"
-        Me.maineme_chi_edu_area_mno6.Size = New System.Drawing.Size(100, 20)
-        Me.maineme_chi_edu_area_mno6.TabIndex = 0
-        '
-        'maineme_chi_edu_area_label6
-        '
-        Me.maineme_chi_edu_area_label6.AutoSize = True
-        Me.maineme_chi_edu_area_label6.Location = New System.Drawing.Point(730, 3)
-        Me.maineme_chi_edu_area_label6.Name = "maineme_chi_edu_area_label6"
-        Me.maineme_chi_edu_area_label6.Size = New System.Drawing.Size(100, 12)
-        Me.maineme_chi_edu_area_label6.TabIndex = 1
-        Me.maineme_chi_edu_area_label6.Text = "住まい"
-        '
-        'maineme_chi_edu_study_mno6
-        '
-        Me.maineme_chi_edu_study_mno6.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_6BindingSource, "study_mno", True))
-        Me.maineme_chi_edu_study_mno6.DataSource = Me.Studymst51BindingSource
-        Me.maineme_chi_edu_study_mno6.DisplayMember = "study_name"
-        Me.maineme_chi_edu_study_mno6.FormattingEnabled = True
-        Me.maineme_chi_edu_study_mno6.Location = New System.Drawing.Point(620, 19)
-        Me.maineme_chi_edu_study_mno6.Name = "maineme_chi_edu_study_mno6"
-        Me.maineme_chi_edu_study_mno6.Size = New System.Drawing.Size(100, 20)
-        Me.maineme_chi_edu_study_mno6.TabIndex = 2
+        'maineme_chi_edu1
+        '
+        Me.maineme_chi_edu1.Controls.Add(Me.maineme_chi_edu_grade_label1)
+        Me.maineme_chi_edu1.Controls.Add(Me.maineme_chi_edu_year_label1)
+        Me.maineme_chi_edu1.Controls.Add(Me.maineme_chi_edu_year_text1)
+        Me.maineme_chi_edu1.Controls.Add(Me.maineme_chi_edu_status_label1)
+        Me.maineme_chi_edu1.Controls.Add(Me.maineme_chi_edu_status_combo1)
+        Me.maineme_chi_edu1.Controls.Add(Me.maineme_chi_edu_fs_age_label1)
+        Me.maineme_chi_edu1.Controls.Add(Me.maineme_chi_edu_age_label1)
+        Me.maineme_chi_edu1.Controls.Add(Me.maineme_chi_edu_fsno_label1)
+        Me.maineme_chi_edu1.Controls.Add(Me.maineme_chi_edu_fsno_text1)
+        Me.maineme_chi_edu1.Controls.Add(Me.maineme_chi_edu_school_val_panel1)
+        Me.maineme_chi_edu1.Controls.Add(Me.maineme_chi_edu_school_type_panel1)
+        Me.maineme_chi_edu1.Controls.Add(Me.maineme_chi_edu_all_val_panel1)
+        Me.maineme_chi_edu1.Dock = System.Windows.Forms.DockStyle.Top
+        Me.maineme_chi_edu1.Location = New System.Drawing.Point(6, 38)
+        Me.maineme_chi_edu1.Name = "maineme_chi_edu1"
+        Me.maineme_chi_edu1.Size = New System.Drawing.Size(957, 124)
+        Me.maineme_chi_edu1.TabIndex = 2
+        '
+        'maineme_chi_edu_grade_label1
+        '
+        Me.maineme_chi_edu_grade_label1.AutoSize = True
+        Me.maineme_chi_edu_grade_label1.Location = New System.Drawing.Point(413, 8)
+        Me.maineme_chi_edu_grade_label1.Name = "maineme_chi_edu_grade_label1"
+        Me.maineme_chi_edu_grade_label1.Size = New System.Drawing.Size(30, 12)
+        Me.maineme_chi_edu_grade_label1.TabIndex = 0
+        Me.maineme_chi_edu_grade_label1.Text = "年生"
+        '
+        'maineme_chi_edu_year_label1
+        '
+        Me.maineme_chi_edu_year_label1.AutoSize = True
+        Me.maineme_chi_edu_year_label1.Location = New System.Drawing.Point(351, 8)
+        Me.maineme_chi_edu_year_label1.Name = "maineme_chi_edu_year_label1"
+        Me.maineme_chi_edu_year_label1.Size = New System.Drawing.Size(30, 12)
+        Me.maineme_chi_edu_year_label1.TabIndex = 1
+        Me.maineme_chi_edu_year_label1.Text = "学年"
+        '
+        'maineme_chi_edu_year_text1
+        '
+        Me.maineme_chi_edu_year_text1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_1BindingSource, "sch_status_grade", True))
+        Me.maineme_chi_edu_year_text1.Location = New System.Drawing.Point(387, 8)
+        Me.maineme_chi_edu_year_text1.Name = "maineme_chi_edu_year_text1"
+        Me.maineme_chi_edu_year_text1.Size = New System.Drawing.Size(20, 12)
+        Me.maineme_chi_edu_year_text1.TabIndex = 2
+        '
+        'maineme_chi_edu_status_label1
+        '
+        Me.maineme_chi_edu_status_label1.AutoSize = True
+        Me.maineme_chi_edu_status_label1.Location = New System.Drawing.Point(229, 8)
+        Me.maineme_chi_edu_status_label1.Name = "maineme_chi_edu_status_label1"
+        Me.maineme_chi_edu_status_label1.Size = New System.Drawing.Size(50, 12)
+        Me.maineme_chi_edu_status_label1.TabIndex = 3
+        Me.maineme_chi_edu_status_label1.Text = "就学状況"
+        '
+        'maineme_chi_edu_status_combo1
+        '
+        Me.maineme_chi_edu_status_combo1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_1BindingSource, "sch_status_mno", True))
+        Me.maineme_chi_edu_status_combo1.Location = New System.Drawing.Point(285, 8)
+        Me.maineme_chi_edu_status_combo1.Name = "maineme_chi_edu_status_combo1"
+        Me.maineme_chi_edu_status_combo1.Size = New System.Drawing.Size(60, 12)
+        Me.maineme_chi_edu_status_combo1.TabIndex = 4
+        '
+        'maineme_chi_edu_fs_age_label1
+        '
+        Me.maineme_chi_edu_fs_age_label1.AutoSize = True
+        Me.maineme_chi_edu_fs_age_label1.Location = New System.Drawing.Point(183, 8)
+        Me.maineme_chi_edu_fs_age_label1.Name = "maineme_chi_edu_fs_age_label1"
+        Me.maineme_chi_edu_fs_age_label1.Size = New System.Drawing.Size(40, 12)
+        Me.maineme_chi_edu_fs_age_label1.TabIndex = 5
+        '
+        'maineme_chi_edu_age_label1
+        '
+        Me.maineme_chi_edu_age_label1.AutoSize = True
+        Me.maineme_chi_edu_age_label1.Location = New System.Drawing.Point(147, 8)
+        Me.maineme_chi_edu_age_label1.Name = "maineme_chi_edu_age_label1"
+        Me.maineme_chi_edu_age_label1.Size = New System.Drawing.Size(30, 12)
+        Me.maineme_chi_edu_age_label1.TabIndex = 6
+        Me.maineme_chi_edu_age_label1.Text = "年齢"
+        '
+        'maineme_chi_edu_fsno_label1
+        '
+        Me.maineme_chi_edu_fsno_label1.AutoSize = True
+        Me.maineme_chi_edu_fsno_label1.Location = New System.Drawing.Point(5, 8)
+        Me.maineme_chi_edu_fsno_label1.Name = "maineme_chi_edu_fsno_label1"
+        Me.maineme_chi_edu_fsno_label1.Size = New System.Drawing.Size(40, 12)
+        Me.maineme_chi_edu_fsno_label1.TabIndex = 7
+        Me.maineme_chi_edu_fsno_label1.Text = "お子様"
+        '
+        'maineme_chi_edu_fsno_text1
+        '
+        Me.maineme_chi_edu_fsno_text1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_1BindingSource, "child_edu_fs_no", True))
+        Me.maineme_chi_edu_fsno_text1.Location = New System.Drawing.Point(51, 8)
+        Me.maineme_chi_edu_fsno_text1.Name = "maineme_chi_edu_fsno_text1"
+        Me.maineme_chi_edu_fsno_text1.Size = New System.Drawing.Size(90, 12)
+        Me.maineme_chi_edu_fsno_text1.TabIndex = 8
+        '
+        'maineme_chi_edu_school_val_panel1
+        '
+        Me.maineme_chi_edu_school_val_panel1.Controls.Add(Me.maineme_chi_edu_mid_school_val1)
+        Me.maineme_chi_edu_school_val_panel1.Controls.Add(Me.maineme_chi_edu_ele_school_val1)
+        Me.maineme_chi_edu_school_val_panel1.Controls.Add(Me.maineme_chi_edu_high_school_val1)
+        Me.maineme_chi_edu_school_val_panel1.Controls.Add(Me.maineme_chi_edu_college_school_val1)
+        Me.maineme_chi_edu_school_val_panel1.Controls.Add(Me.maineme_chi_edu_kind_school_val1)
+        Me.maineme_chi_edu_school_val_panel1.Controls.Add(Me.maineme_chi_edu_colleges_val_label1)
+        Me.maineme_chi_edu_school_val_panel1.Controls.Add(Me.maineme_chi_edu_college_val_det_btn1)
+        Me.maineme_chi_edu_school_val_panel1.Controls.Add(Me.maineme_chi_edu_college_val_label1)
+        Me.maineme_chi_edu_school_val_panel1.Controls.Add(Me.maineme_chi_edu_high_val_det_btn1)
+        Me.maineme_chi_edu_school_val_panel1.Controls.Add(Me.maineme_chi_edu_high_val_label1)
+        Me.maineme_chi_edu_school_val_panel1.Controls.Add(Me.maineme_chi_edu_mid_val_det_btn1)
+        Me.maineme_chi_edu_school_val_panel1.Controls.Add(Me.maineme_chi_edu_mid_val_label1)
+        Me.maineme_chi_edu_school_val_panel1.Controls.Add(Me.maineme_chi_edu_ele_val_det_btn1)
+        Me.maineme_chi_edu_school_val_panel1.Controls.Add(Me.maineme_chi_edu_ele_val_label1)
+        Me.maineme_chi_edu_school_val_panel1.Controls.Add(Me.maineme_chi_edu_kind_val_det_btn1)
+        Me.maineme_chi_edu_school_val_panel1.Controls.Add(Me.maineme_chi_edu_kind_val_label1)
+        Me.maineme_chi_edu_school_val_panel1.Controls.Add(Me.maineme_chi_edu_school_val_label1)
+        Me.maineme_chi_edu_school_val_panel1.Controls.Add(Me.maineme_chi_edu_school_test_val_btn1)
+        Me.maineme_chi_edu_school_val_panel1.Location = New System.Drawing.Point(3, 74)
+        Me.maineme_chi_edu_school_val_panel1.Name = "maineme_chi_edu_school_val_panel1"
+        Me.maineme_chi_edu_school_val_panel1.Size = New System.Drawing.Size(845, 46)
+        Me.maineme_chi_edu_school_val_panel1.TabIndex = 9
+        '
+        'maineme_chi_edu_mid_school_val1
+        '
+        Me.maineme_chi_edu_mid_school_val1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_1BindingSource, "mid_school_val", True))
+        Me.maineme_chi_edu_mid_school_val1.Location = New System.Drawing.Point(290, 19)
+        Me.maineme_chi_edu_mid_school_val1.Name = "maineme_chi_edu_mid_school_val1"
+        Me.maineme_chi_edu_mid_school_val1.Size = New System.Drawing.Size(58, 19)
+        Me.maineme_chi_edu_mid_school_val1.TabIndex = 0
+        '
+        'maineme_chi_edu_ele_school_val1
+        '
+        Me.maineme_chi_edu_ele_school_val1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_1BindingSource, "ele_school_val", True))
+        Me.maineme_chi_edu_ele_school_val1.Location = New System.Drawing.Point(180, 19)
+        Me.maineme_chi_edu_ele_school_val1.Name = "maineme_chi_edu_ele_school_val1"
+        Me.maineme_chi_edu_ele_school_val1.Size = New System.Drawing.Size(58, 19)
+        Me.maineme_chi_edu_ele_school_val1.TabIndex = 1
+        '
+        'maineme_chi_edu_high_school_val1
+        '
+        Me.maineme_chi_edu_high_school_val1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_1BindingSource, "high_school_val", True))
+        Me.maineme_chi_edu_high_school_val1.Location = New System.Drawing.Point(400, 19)
+        Me.maineme_chi_edu_high_school_val1.Name = "maineme_chi_edu_high_school_val1"
+        Me.maineme_chi_edu_high_school_val1.Size = New System.Drawing.Size(58, 19)
+        Me.maineme_chi_edu_high_school_val1.TabIndex = 2
+        '
+        'maineme_chi_edu_college_school_val1
+        '
+        Me.maineme_chi_edu_college_school_val1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_1BindingSource, "univ_school_val", True))
+        Me.maineme_chi_edu_college_school_val1.Location = New System.Drawing.Point(510, 19)
+        Me.maineme_chi_edu_college_school_val1.Name = "maineme_chi_edu_college_school_val1"
+        Me.maineme_chi_edu_college_school_val1.Size = New System.Drawing.Size(58, 19)
+        Me.maineme_chi_edu_college_school_val1.TabIndex = 3
+        '
+        'maineme_chi_edu_kind_school_val1
+        '
+        Me.maineme_chi_edu_kind_school_val1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_1BindingSource, "kind_school_val", True))
+        Me.maineme_chi_edu_kind_school_val1.Location = New System.Drawing.Point(70, 19)
+        Me.maineme_chi_edu_kind_school_val1.Name = "maineme_chi_edu_kind_school_val1"
+        Me.maineme_chi_edu_kind_school_val1.Size = New System.Drawing.Size(58, 19)
+        Me.maineme_chi_edu_kind_school_val1.TabIndex = 4
+        '
+        'maineme_chi_edu_colleges_val_label1
+        '
+        Me.maineme_chi_edu_colleges_val_label1.AutoSize = True
+        Me.maineme_chi_edu_colleges_val_label1.Location = New System.Drawing.Point(620, 3)
+        Me.maineme_chi_edu_colleges_val_label1.Name = "maineme_chi_edu_colleges_val_label1"
+        Me.maineme_chi_edu_colleges_val_label1.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_colleges_val_label1.TabIndex = 5
+        Me.maineme_chi_edu_colleges_val_label1.Text = "大学等"
+        '
+        'maineme_chi_edu_college_val_det_btn1
+        '
+        Me.maineme_chi_edu_college_val_det_btn1.Location = New System.Drawing.Point(570, 18)
+        Me.maineme_chi_edu_college_val_det_btn1.Name = "maineme_chi_edu_college_val_det_btn1"
+        Me.maineme_chi_edu_college_val_det_btn1.Size = New System.Drawing.Size(40, 21)
+        Me.maineme_chi_edu_college_val_det_btn1.TabIndex = 6
+        Me.maineme_chi_edu_college_val_det_btn1.Text = "詳細"
+        Me.maineme_chi_edu_college_val_det_btn1.UseVisualStyleBackColor = True
+        '
+        'maineme_chi_edu_college_val_label1
+        '
+        Me.maineme_chi_edu_college_val_label1.AutoSize = True
+        Me.maineme_chi_edu_college_val_label1.Location = New System.Drawing.Point(510, 3)
+        Me.maineme_chi_edu_college_val_label1.Name = "maineme_chi_edu_college_val_label1"
+        Me.maineme_chi_edu_college_val_label1.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_college_val_label1.TabIndex = 7
+        Me.maineme_chi_edu_college_val_label1.Text = "大学"
+        '
+        'maineme_chi_edu_high_val_det_btn1
+        '
+        Me.maineme_chi_edu_high_val_det_btn1.Location = New System.Drawing.Point(460, 18)
+        Me.maineme_chi_edu_high_val_det_btn1.Name = "maineme_chi_edu_high_val_det_btn1"
+        Me.maineme_chi_edu_high_val_det_btn1.Size = New System.Drawing.Size(40, 21)
+        Me.maineme_chi_edu_high_val_det_btn1.TabIndex = 8
+        Me.maineme_chi_edu_high_val_det_btn1.Text = "詳細"
+        Me.maineme_chi_edu_high_val_det_btn1.UseVisualStyleBackColor = True
+        '
+        'maineme_chi_edu_high_val_label1
+        '
+        Me.maineme_chi_edu_high_val_label1.AutoSize = True
+        Me.maineme_chi_edu_high_val_label1.Location = New System.Drawing.Point(400, 3)
+        Me.maineme_chi_edu_high_val_label1.Name = "maineme_chi_edu_high_val_label1"
+        Me.maineme_chi_edu_high_val_label1.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_high_val_label1.TabIndex = 9
+        Me.maineme_chi_edu_high_val_label1.Text = "高校"
+        '
+        'maineme_chi_edu_mid_val_det_btn1
+        '
+        Me.maineme_chi_edu_mid_val_det_btn1.Location = New System.Drawing.Point(350, 18)
+        Me.maineme_chi_edu_mid_val_det_btn1.Name = "maineme_chi_edu_mid_val_det_btn1"
+        Me.maineme_chi_edu_mid_val_det_btn1.Size = New System.Drawing.Size(40, 21)
+        Me.maineme_chi_edu_mid_val_det_btn1.TabIndex = 10
+        Me.maineme_chi_edu_mid_val_det_btn1.Text = "詳細"
+        Me.maineme_chi_edu_mid_val_det_btn1.UseVisualStyleBackColor = True
+        '
+        'maineme_chi_edu_mid_val_label1
+        '
+        Me.maineme_chi_edu_mid_val_label1.AutoSize = True
+        Me.maineme_chi_edu_mid_val_label1.Location = New System.Drawing.Point(290, 3)
+        Me.maineme_chi_edu_mid_val_label1.Name = "maineme_chi_edu_mid_val_label1"
+        Me.maineme_chi_edu_mid_val_label1.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_mid_val_label1.TabIndex = 11
+        Me.maineme_chi_edu_mid_val_label1.Text = "中学校"
+        '
+        'maineme_chi_edu_ele_val_det_btn1
+        '
+        Me.maineme_chi_edu_ele_val_det_btn1.Location = New System.Drawing.Point(240, 18)
+        Me.maineme_chi_edu_ele_val_det_btn1.Name = "maineme_chi_edu_ele_val_det_btn1"
+        Me.maineme_chi_edu_ele_val_det_btn1.Size = New System.Drawing.Size(40, 21)
+        Me.maineme_chi_edu_ele_val_det_btn1.TabIndex = 12
+        Me.maineme_chi_edu_ele_val_det_btn1.Text = "詳細"
+        Me.maineme_chi_edu_ele_val_det_btn1.UseVisualStyleBackColor = True
+        '
+        'maineme_chi_edu_ele_val_label1
+        '
+        Me.maineme_chi_edu_ele_val_label1.AutoSize = True
+        Me.maineme_chi_edu_ele_val_label1.Location = New System.Drawing.Point(180, 3)
+        Me.maineme_chi_edu_ele_val_label1.Name = "maineme_chi_edu_ele_val_label1"
+        Me.maineme_chi_edu_ele_val_label1.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_ele_val_label1.TabIndex = 13
+        Me.maineme_chi_edu_ele_val_label1.Text = "小学校"
+        '
+        'maineme_chi_edu_kind_val_det_btn1
+        '
+        Me.maineme_chi_edu_kind_val_det_btn1.Location = New System.Drawing.Point(130, 18)
+        Me.maineme_chi_edu_kind_val_det_btn1.Name = "maineme_chi_edu_kind_val_det_btn1"
+        Me.maineme_chi_edu_kind_val_det_btn1.Size = New System.Drawing.Size(40, 21)
+        Me.maineme_chi_edu_kind_val_det_btn1.TabIndex = 14
+        Me.maineme_chi_edu_kind_val_det_btn1.Text = "詳細"
+        Me.maineme_chi_edu_kind_val_det_btn1.UseVisualStyleBackColor = True
+        '
+        'maineme_chi_edu_kind_val_label1
+        '
+        Me.maineme_chi_edu_kind_val_label1.AutoSize = True
+        Me.maineme_chi_edu_kind_val_label1.Location = New System.Drawing.Point(70, 3)
+        Me.maineme_chi_edu_kind_val_label1.Name = "maineme_chi_edu_kind_val_label1"
+        Me.maineme_chi_edu_kind_val_label1.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_kind_val_label1.TabIndex = 15
+        Me.maineme_chi_edu_kind_val_label1.Text = "幼稚園"
+        '
+        'maineme_chi_edu_school_val_label1
+        '
+        Me.maineme_chi_edu_school_val_label1.AutoSize = True
+        Me.maineme_chi_edu_school_val_label1.Location = New System.Drawing.Point(5, 24)
+        Me.maineme_chi_edu_school_val_label1.Name = "maineme_chi_edu_school_val_label1"
+        Me.maineme_chi_edu_school_val_label1.Size = New System.Drawing.Size(60, 12)
+        Me.maineme_chi_edu_school_val_label1.TabIndex = 16
+        Me.maineme_chi_edu_school_val_label1.Text = "教育費"
+        '
+        'maineme_chi_edu_school_test_val_btn1
+        '
+        Me.maineme_chi_edu_school_test_val_btn1.Location = New System.Drawing.Point(620, 17)
+        Me.maineme_chi_edu_school_test_val_btn1.Name = "maineme_chi_edu_school_test_val_btn1"
+        Me.maineme_chi_edu_school_test_val_btn1.Size = New System.Drawing.Size(100, 23)
+        Me.maineme_chi_edu_school_test_val_btn1.TabIndex = 17
+        Me.maineme_chi_edu_school_test_val_btn1.Text = "教育費参考資料"
+        Me.maineme_chi_edu_school_test_val_btn1.UseVisualStyleBackColor = True
+        '
+        'maineme_chi_edu_school_type_panel1
+        '
+        Me.maineme_chi_edu_school_type_panel1.Controls.Add(Me.maineme_chi_edu_area_mno1)
+        Me.maineme_chi_edu_school_type_panel1.Controls.Add(Me.maineme_chi_edu_area_label1)
+        Me.maineme_chi_edu_school_type_panel1.Controls.Add(Me.maineme_chi_edu_study_mno1)
+        Me.maineme_chi_edu_school_type_panel1.Controls.Add(Me.maineme_chi_edu_colleges_label1)
+        Me.maineme_chi_edu_school_type_panel1.Controls.Add(Me.maineme_chi_edu_college_mno1)
+        Me.maineme_chi_edu_school_type_panel1.Controls.Add(Me.maineme_chi_edu_high_school_mno1)
+        Me.maineme_chi_edu_school_type_panel1.Controls.Add(Me.maineme_chi_edu_mid_school_mno1)
+        Me.maineme_chi_edu_school_type_panel1.Controls.Add(Me.maineme_chi_edu_ele_school_mno1)
+        Me.maineme_chi_edu_school_type_panel1.Controls.Add(Me.maineme_chi_edu_kind_school_mno1)
+        Me.maineme_chi_edu_school_type_panel1.Controls.Add(Me.maineme_chi_edu_school_type_label1)
+        Me.maineme_chi_edu_school_type_panel1.Controls.Add(Me.maineme_chi_edu_college_label1)
+        Me.maineme_chi_edu_school_type_panel1.Controls.Add(Me.maineme_chi_edu_high_school_label1)
+        Me.maineme_chi_edu_school_type_panel1.Controls.Add(Me.maineme_chi_edu_mid_school_label1)
+        Me.maineme_chi_edu_school_type_panel1.Controls.Add(Me.maineme_chi_edu_ele_school_label1)
+        Me.maineme_chi_edu_school_type_panel1.Controls.Add(Me.maineme_chi_edu_kind_school_label1)
+        Me.maineme_chi_edu_school_type_panel1.Location = New System.Drawing.Point(3, 26)
+        Me.maineme_chi_edu_school_type_panel1.Name = "maineme_chi_edu_school_type_panel1"
+        Me.maineme_chi_edu_school_type_panel1.Size = New System.Drawing.Size(947, 46)
+        Me.maineme_chi_edu_school_type_panel1.TabIndex = 10
+        '
+        'maineme_chi_edu_area_mno1
+        '
+        Me.maineme_chi_edu_area_mno1.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_1BindingSource, "area_mno", True))
+        Me.maineme_chi_edu_area_mno1.DataSource = Me.Areamst1BindingSource1
+        Me.maineme_chi_edu_area_mno1.DisplayMember = "area_name"
+        Me.maineme_chi_edu_area_mno1.FormattingEnabled = True
+        Me.maineme_chi_edu_area_mno1.Location = New System.Drawing.Point(730, 19)
+        Me.maineme_chi_edu_area_mno1.Name = "maineme_chi_edu_area_mno1"
+        Me.maineme_chi_edu_area_mno1.Size = New System.Drawing.Size(100, 20)
+        Me.maineme_chi_edu_area_mno1.TabIndex = 0
+        Me.maineme_chi_edu_area_mno1.ValueMember = "area_name"
+        '
+        'maineme_chi_edu_area_label1
+        '
+        Me.maineme_chi_edu_area_label1.AutoSize = True
+        Me.maineme_chi_edu_area_label1.Location = New System.Drawing.Point(730, 3)
+        Me.maineme_chi_edu_area_label1.Name = "maineme_chi_edu_area_label1"
+        Me.maineme_chi_edu_area_label1.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_area_label1.TabIndex = 1
+        Me.maineme_chi_edu_area_label1.Text = "住まい"
+        '
+        'maineme_chi_edu_study_mno1
+        '
+        Me.maineme_chi_edu_study_mno1.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_1BindingSource, "study_mno", True))
+        Me.maineme_chi_edu_study_mno1.DataSource = Me.Studymst1BindingSource1
+        Me.maineme_chi_edu_study_mno1.DisplayMember = "study_name"
+        Me.maineme_chi_edu_study_mno1.FormattingEnabled = True
+        Me.maineme_chi_edu_study_mno1.Location = New System.Drawing.Point(620, 19)
+        Me.maineme_chi_edu_study_mno1.Name = "maineme_chi_edu_study_mno1"
+        Me.maineme_chi_edu_study_mno1.Size = New System.Drawing.Size(100, 20)
+        Me.maineme_chi_edu_study_mno1.TabIndex = 2
+        Me.maineme_chi_edu_study_mno1.ValueMember = "study_name"
+        '
+        'maineme_chi_edu_colleges_label1
+        '
+        Me.maineme_chi_edu_colleges_label1.AutoSize = True
+        Me.maineme_chi_edu_colleges_label1.Location = New System.Drawing.Point(620, 3)
+        Me.maineme_chi_edu_colleges_label1.Name = "maineme_chi_edu_colleges_label1"
+        Me.maineme_chi_edu_colleges_label1.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_colleges_label1.TabIndex = 3
+        Me.maineme_chi_edu_colleges_label1.Text = "学部"
+        '
+        'maineme_chi_edu_college_mno1
+        '
+        Me.maineme_chi_edu_college_mno1.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_1BindingSource, "collenge_mno", True))
+        Me.maineme_chi_edu_college_mno1.DataSource = Me.Collengemst1BindingSource1
+        Me.maineme_chi_edu_college_mno1.DisplayMember = "collenge_name"
+        Me.maineme_chi_edu_college_mno1.FormattingEnabled = True
+        Me.maineme_chi_edu_college_mno1.Location = New System.Drawing.Point(510, 19)
+        Me.maineme_chi_edu_college_mno1.Name = "maineme_chi_edu_college_mno1"
+        Me.maineme_chi_edu_college_mno1.Size = New System.Drawing.Size(100, 20)
+        Me.maineme_chi_edu_college_mno1.TabIndex = 4
+        Me.maineme_chi_edu_college_mno1.ValueMember = "collenge_name"
+        '
+        'maineme_chi_edu_high_school_mno1
+        '
+        Me.maineme_chi_edu_high_school_mno1.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_1BindingSource, "high_school_mno", True))
+        Me.maineme_chi_edu_high_school_mno1.DataSource = Me.SchoolmstmeBindingSource
+        Me.maineme_chi_edu_high_school_mno1.DisplayMember = "school_name"
+        Me.maineme_chi_edu_high_school_mno1.FormattingEnabled = True
+        Me.maineme_chi_edu_high_school_mno1.Location = New System.Drawing.Point(400, 19)
+        Me.maineme_chi_edu_high_school_mno1.Name = "maineme_chi_edu_high_school_mno1"
+        Me.maineme_chi_edu_high_school_mno1.Size = New System.Drawing.Size(100, 20)
+        Me.maineme_chi_edu_high_school_mno1.TabIndex = 5
+        Me.maineme_chi_edu_high_school_mno1.ValueMember = "school_name"
+        '
+        'maineme_chi_edu_mid_school_mno1
+        '
+        Me.maineme_chi_edu_mid_school_mno1.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_1BindingSource, "mid_school_mno", True))
+        Me.maineme_chi_edu_mid_school_mno1.DataSource = Me.Schoolmstme1BindingSource1
+        Me.maineme_chi_edu_mid_school_mno1.DisplayMember = "school_name"
+        Me.maineme_chi_edu_mid_school_mno1.FormattingEnabled = True
+        Me.maineme_chi_edu_mid_school_mno1.Location = New System.Drawing.Point(290, 19)
+        Me.maineme_chi_edu_mid_school_mno1.Name = "maineme_chi_edu_mid_school_mno1"
+        Me.maineme_chi_edu_mid_school_mno1.Size = New System.Drawing.Size(100, 20)
+        Me.maineme_chi_edu_mid_school_mno1.TabIndex = 6
+        Me.maineme_chi_edu_mid_school_mno1.ValueMember = "school_name"
+        '
+        'maineme_chi_edu_ele_school_mno1
+        '
+        Me.maineme_chi_edu_ele_school_mno1.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_1BindingSource, "ele_school_mno", True))
+        Me.maineme_chi_edu_ele_school_mno1.DataSource = Me.Schoolmstme2BindingSource1
+        Me.maineme_chi_edu_ele_school_mno1.DisplayMember = "school_name"
+        Me.maineme_chi_edu_ele_school_mno1.FormattingEnabled = True
+        Me.maineme_chi_edu_ele_school_mno1.Location = New System.Drawing.Point(180, 19)
+        Me.maineme_chi_edu_ele_school_mno1.Name = "maineme_chi_edu_ele_school_mno1"
+        Me.maineme_chi_edu_ele_school_mno1.Size = New System.Drawing.Size(100, 20)
+        Me.maineme_chi_edu_ele_school_mno1.TabIndex = 7
+        Me.maineme_chi_edu_ele_school_mno1.ValueMember = "school_name"
+        '
+        'maineme_chi_edu_kind_school_mno1
+        '
+        Me.maineme_chi_edu_kind_school_mno1.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_1BindingSource, "kind_school_mno", True))
+        Me.maineme_chi_edu_kind_school_mno1.DataSource = Me.Schoolmstme3BindingSource1
+        Me.maineme_chi_edu_kind_school_mno1.DisplayMember = "school_name"
+        Me.maineme_chi_edu_kind_school_mno1.FormattingEnabled = True
+        Me.maineme_chi_edu_kind_school_mno1.Location = New System.Drawing.Point(70, 19)
+        Me.maineme_chi_edu_kind_school_mno1.Name = "maineme_chi_edu_kind_school_mno1"
+        Me.maineme_chi_edu_kind_school_mno1.Size = New System.Drawing.Size(100, 20)
+        Me.maineme_chi_edu_kind_school_mno1.TabIndex = 8
+        Me.maineme_chi_edu_kind_school_mno1.ValueMember = "school_name"
+        '
+        'maineme_chi_edu_school_type_label1
+        '
+        Me.maineme_chi_edu_school_type_label1.AutoSize = True
+        Me.maineme_chi_edu_school_type_label1.Location = New System.Drawing.Point(5, 24)
+        Me.maineme_chi_edu_school_type_label1.Name = "maineme_chi_edu_school_type_label1"
+        Me.maineme_chi_edu_school_type_label1.Size = New System.Drawing.Size(60, 12)
+        Me.maineme_chi_edu_school_type_label1.TabIndex = 9
+        Me.maineme_chi_edu_school_type_label1.Text = "学校種別"
+        '
+        'maineme_chi_edu_college_label1
+        '
+        Me.maineme_chi_edu_college_label1.AutoSize = True
+        Me.maineme_chi_edu_college_label1.Location = New System.Drawing.Point(510, 3)
+        Me.maineme_chi_edu_college_label1.Name = "maineme_chi_edu_college_label1"
+        Me.maineme_chi_edu_college_label1.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_college_label1.TabIndex = 10
+        Me.maineme_chi_edu_college_label1.Text = "大学"
+        '
+        'maineme_chi_edu_high_school_label1
+        '
+        Me.maineme_chi_edu_high_school_label1.AutoSize = True
+        Me.maineme_chi_edu_high_school_label1.Location = New System.Drawing.Point(400, 3)
+        Me.maineme_chi_edu_high_school_label1.Name = "maineme_chi_edu_high_school_label1"
+        Me.maineme_chi_edu_high_school_label1.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_high_school_label1.TabIndex = 11
+        Me.maineme_chi_edu_high_school_label1.Text = "高校"
+        '
+        'maineme_chi_edu_mid_school_label1
+        '
+        Me.maineme_chi_edu_mid_school_label1.AutoSize = True
+        Me.maineme_chi_edu_mid_school_label1.Location = New System.Drawing.Point(290, 3)
+        Me.maineme_chi_edu_mid_school_label1.Name = "maineme_chi_edu_mid_school_label1"
+        Me.maineme_chi_edu_mid_school_label1.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_mid_school_label1.TabIndex = 12
+        Me.maineme_chi_edu_mid_school_label1.Text = "中学校"
+        '
+        'maineme_chi_edu_ele_school_label1
+        '
+        Me.maineme_chi_edu_ele_school_label1.AutoSize = True
+        Me.maineme_chi_edu_ele_school_label1.Location = New System.Drawing.Point(180, 3)
+        Me.maineme_chi_edu_ele_school_label1.Name = "maineme_chi_edu_ele_school_label1"
+        Me.maineme_chi_edu_ele_school_label1.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_ele_school_label1.TabIndex = 13
+        Me.maineme_chi_edu_ele_school_label1.Text = "小学校"
+        '
+        'maineme_chi_edu_kind_school_label1
+        '
+        Me.maineme_chi_edu_kind_school_label1.AutoSize = True
+        Me.maineme_chi_edu_kind_school_label1.Location = New System.Drawing.Point(70, 3)
+        Me.maineme_chi_edu_kind_school_label1.Name = "maineme_chi_edu_kind_school_label1"
+        Me.maineme_chi_edu_kind_school_label1.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_kind_school_label1.TabIndex = 14
+        Me.maineme_chi_edu_kind_school_label1.Text = "幼稚園"
+        '
+        'maineme_chi_edu_all_val_panel1
+        '
+        Me.maineme_chi_edu_all_val_panel1.Controls.Add(Me.maineme_chi_edu_all_val_label1)
+        Me.maineme_chi_edu_all_val_panel1.Controls.Add(Me.maineme_chi_edu_all_upval_label1)
+        Me.maineme_chi_edu_all_val_panel1.Controls.Add(Me.maineme_chi_edu_all_vals_label1)
+        Me.maineme_chi_edu_all_val_panel1.Location = New System.Drawing.Point(851, 74)
+        Me.maineme_chi_edu_all_val_panel1.Name = "maineme_chi_edu_all_val_panel1"
+        Me.maineme_chi_edu_all_val_panel1.Size = New System.Drawing.Size(97, 46)
+        Me.maineme_chi_edu_all_val_panel1.TabIndex = 11
+        '
+        'maineme_chi_edu_all_val_label1
+        '
+        Me.maineme_chi_edu_all_val_label1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_1BindingSource, "all_val", True))
+        Me.maineme_chi_edu_all_val_label1.Location = New System.Drawing.Point(3, 17)
+        Me.maineme_chi_edu_all_val_label1.Name = "maineme_chi_edu_all_val_label1"
+        Me.maineme_chi_edu_all_val_label1.Size = New System.Drawing.Size(80, 12)
+        Me.maineme_chi_edu_all_val_label1.TabIndex = 0
+        '
+        'maineme_chi_edu_all_upval_label1
+        '
+        Me.maineme_chi_edu_all_upval_label1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_1BindingSource, "upall_val", True))
+        Me.maineme_chi_edu_all_upval_label1.Location = New System.Drawing.Point(3, 30)
+        Me.maineme_chi_edu_all_upval_label1.Name = "maineme_chi_edu_all_upval_label1"
+        Me.maineme_chi_edu_all_upval_label1.Size = New System.Drawing.Size(80, 12)
+        Me.maineme_chi_edu_all_upval_label1.TabIndex = 1
+        '
+        'maineme_chi_edu_all_vals_label1
+        '
+        Me.maineme_chi_edu_all_vals_label1.AutoSize = True
+        Me.maineme_chi_edu_all_vals_label1.Location = New System.Drawing.Point(3, 3)
+        Me.maineme_chi_edu_all_vals_label1.Name = "maineme_chi_edu_all_vals_label1"
+        Me.maineme_chi_edu_all_vals_label1.Size = New System.Drawing.Size(60, 12)
+        Me.maineme_chi_edu_all_vals_label1.TabIndex = 2
+        Me.maineme_chi_edu_all_vals_label1.Text = "合計金額"
+        '
+        'maineme_chi_edu2
+        '
+        Me.maineme_chi_edu2.Controls.Add(Me.maineme_chi_edu_grade_label2)
+        Me.maineme_chi_edu2.Controls.Add(Me.maineme_chi_edu_year_label2)
+        Me.maineme_chi_edu2.Controls.Add(Me.maineme_chi_edu_year_text2)
+        Me.maineme_chi_edu2.Controls.Add(Me.maineme_chi_edu_status_label2)
+        Me.maineme_chi_edu2.Controls.Add(Me.maineme_chi_edu_status_combo2)
+        Me.maineme_chi_edu2.Controls.Add(Me.maineme_chi_edu_fs_age_label2)
+        Me.maineme_chi_edu2.Controls.Add(Me.maineme_chi_edu_age_label2)
+        Me.maineme_chi_edu2.Controls.Add(Me.maineme_chi_edu_fsno_label2)
+        Me.maineme_chi_edu2.Controls.Add(Me.maineme_chi_edu_fsno_text2)
+        Me.maineme_chi_edu2.Controls.Add(Me.maineme_chi_edu_school_val_panel2)
+        Me.maineme_chi_edu2.Controls.Add(Me.maineme_chi_edu_school_type_panel2)
+        Me.maineme_chi_edu2.Controls.Add(Me.maineme_chi_edu_all_val_panel2)
+        Me.maineme_chi_edu2.Dock = System.Windows.Forms.DockStyle.Top
+        Me.maineme_chi_edu2.Location = New System.Drawing.Point(6, 166)
+        Me.maineme_chi_edu2.Name = "maineme_chi_edu2"
+        Me.maineme_chi_edu2.Size = New System.Drawing.Size(957, 124)
+        Me.maineme_chi_edu2.TabIndex = 3
+        '
+        'maineme_chi_edu_grade_label2
+        '
+        Me.maineme_chi_edu_grade_label2.AutoSize = True
+        Me.maineme_chi_edu_grade_label2.Location = New System.Drawing.Point(413, 8)
+        Me.maineme_chi_edu_grade_label2.Name = "maineme_chi_edu_grade_label2"
+        Me.maineme_chi_edu_grade_label2.Size = New System.Drawing.Size(30, 12)
+        Me.maineme_chi_edu_grade_label2.TabIndex = 0
+        Me.maineme_chi_edu_grade_label2.Text = "年生"
+        '
+        'maineme_chi_edu_year_label2
+        '
+        Me.maineme_chi_edu_year_label2.AutoSize = True
+        Me.maineme_chi_edu_year_label2.Location = New System.Drawing.Point(351, 8)
+        Me.maineme_chi_edu_year_label2.Name = "maineme_chi_edu_year_label2"
+        Me.maineme_chi_edu_year_label2.Size = New System.Drawing.Size(30, 12)
+        Me.maineme_chi_edu_year_label2.TabIndex = 1
+        Me.maineme_chi_edu_year_label2.Text = "学年"
+        '
+        'maineme_chi_edu_year_text2
+        '
+        Me.maineme_chi_edu_year_text2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_2BindingSource, "sch_status_grade", True))
+        Me.maineme_chi_edu_year_text2.Location = New System.Drawing.Point(387, 8)
+        Me.maineme_chi_edu_year_text2.Name = "maineme_chi_edu_year_text2"
+        Me.maineme_chi_edu_year_text2.Size = New System.Drawing.Size(20, 12)
+        Me.maineme_chi_edu_year_text2.TabIndex = 2
+        '
+        'maineme_chi_edu_status_label2
+        '
+        Me.maineme_chi_edu_status_label2.AutoSize = True
+        Me.maineme_chi_edu_status_label2.Location = New System.Drawing.Point(229, 8)
+        Me.maineme_chi_edu_status_label2.Name = "maineme_chi_edu_status_label2"
+        Me.maineme_chi_edu_status_label2.Size = New System.Drawing.Size(50, 12)
+        Me.maineme_chi_edu_status_label2.TabIndex = 3
+        Me.maineme_chi_edu_status_label2.Text = "就学状況"
+        '
+        'maineme_chi_edu_status_combo2
+        '
+        Me.maineme_chi_edu_status_combo2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_2BindingSource, "sch_status_mno", True))
+        Me.maineme_chi_edu_status_combo2.Location = New System.Drawing.Point(285, 8)
+        Me.maineme_chi_edu_status_combo2.Name = "maineme_chi_edu_status_combo2"
+        Me.maineme_chi_edu_status_combo2.Size = New System.Drawing.Size(60, 12)
+        Me.maineme_chi_edu_status_combo2.TabIndex = 4
+        '
+        'maineme_chi_edu_fs_age_label2
+        '
+        Me.maineme_chi_edu_fs_age_label2.AutoSize = True
+        Me.maineme_chi_edu_fs_age_label2.Location = New System.Drawing.Point(183, 8)
+        Me.maineme_chi_edu_fs_age_label2.Name = "maineme_chi_edu_fs_age_label2"
+        Me.maineme_chi_edu_fs_age_label2.Size = New System.Drawing.Size(40, 12)
+        Me.maineme_chi_edu_fs_age_label2.TabIndex = 5
+        '
+        'maineme_chi_edu_age_label2
+        '
+        Me.maineme_chi_edu_age_label2.AutoSize = True
+        Me.maineme_chi_edu_age_label2.Location = New System.Drawing.Point(147, 8)
+        Me.maineme_chi_edu_age_label2.Name = "maineme_chi_edu_age_label2"
+        Me.maineme_chi_edu_age_label2.Size = New System.Drawing.Size(30, 12)
+        Me.maineme_chi_edu_age_label2.TabIndex = 6
+        Me.maineme_chi_edu_age_label2.Text = "年齢"
+        '
+        'maineme_chi_edu_fsno_label2
+        '
+        Me.maineme_chi_edu_fsno_label2.AutoSize = True
+        Me.maineme_chi_edu_fsno_label2.Location = New System.Drawing.Point(5, 8)
+        Me.maineme_chi_edu_fsno_label2.Name = "maineme_chi_edu_fsno_label2"
+        Me.maineme_chi_edu_fsno_label2.Size = New System.Drawing.Size(40, 12)
+        Me.maineme_chi_edu_fsno_label2.TabIndex = 7
+        Me.maineme_chi_edu_fsno_label2.Text = "お子様"
+        '
+        'maineme_chi_edu_fsno_text2
+        '
+        Me.maineme_chi_edu_fsno_text2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_2BindingSource, "child_edu_fs_no", True))
+        Me.maineme_chi_edu_fsno_text2.Location = New System.Drawing.Point(51, 8)
+        Me.maineme_chi_edu_fsno_text2.Name = "maineme_chi_edu_fsno_text2"
+        Me.maineme_chi_edu_fsno_text2.Size = New System.Drawing.Size(90, 12)
+        Me.maineme_chi_edu_fsno_text2.TabIndex = 8
+        '
+        'maineme_chi_edu_school_val_panel2
+        '
+        Me.maineme_chi_edu_school_val_panel2.Controls.Add(Me.maineme_chi_edu_ele_school_val2)
+        Me.maineme_chi_edu_school_val_panel2.Controls.Add(Me.maineme_chi_edu_kind_school_val2)
+        Me.maineme_chi_edu_school_val_panel2.Controls.Add(Me.maineme_chi_edu_colleges_val_label2)
+        Me.maineme_chi_edu_school_val_panel2.Controls.Add(Me.maineme_chi_edu_college_val_det_btn2)
+        Me.maineme_chi_edu_school_val_panel2.Controls.Add(Me.maineme_chi_edu_college_val_label2)
+        Me.maineme_chi_edu_school_val_panel2.Controls.Add(Me.maineme_chi_edu_high_val_det_btn2)
+        Me.maineme_chi_edu_school_val_panel2.Controls.Add(Me.maineme_chi_edu_high_val_label2)
+        Me.maineme_chi_edu_school_val_panel2.Controls.Add(Me.maineme_chi_edu_mid_val_det_btn2)
+        Me.maineme_chi_edu_school_val_panel2.Controls.Add(Me.maineme_chi_edu_mid_val_label2)
+        Me.maineme_chi_edu_school_val_panel2.Controls.Add(Me.maineme_chi_edu_ele_val_det_btn2)
+        Me.maineme_chi_edu_school_val_panel2.Controls.Add(Me.maineme_chi_edu_ele_val_label2)
+        Me.maineme_chi_edu_school_val_panel2.Controls.Add(Me.maineme_chi_edu_kind_val_det_btn2)
+        Me.maineme_chi_edu_school_val_panel2.Controls.Add(Me.maineme_chi_edu_kind_val_label2)
+        Me.maineme_chi_edu_school_val_panel2.Controls.Add(Me.maineme_chi_edu_school_val_label2)
+        Me.maineme_chi_edu_school_val_panel2.Controls.Add(Me.maineme_chi_edu_mid_school_val2)
+        Me.maineme_chi_edu_school_val_panel2.Controls.Add(Me.maineme_chi_edu_high_school_val2)
+        Me.maineme_chi_edu_school_val_panel2.Controls.Add(Me.maineme_chi_edu_college_school_val2)
+        Me.maineme_chi_edu_school_val_panel2.Controls.Add(Me.maineme_chi_edu_school_test_val_btn2)
+        Me.maineme_chi_edu_school_val_panel2.Location = New System.Drawing.Point(3, 74)
+        Me.maineme_chi_edu_school_val_panel2.Name = "maineme_chi_edu_school_val_panel2"
+        Me.maineme_chi_edu_school_val_panel2.Size = New System.Drawing.Size(845, 46)
+        Me.maineme_chi_edu_school_val_panel2.TabIndex = 9
+        '
+        'maineme_chi_edu_ele_school_val2
+        '
+        Me.maineme_chi_edu_ele_school_val2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_2BindingSource, "ele_school_val", True))
+        Me.maineme_chi_edu_ele_school_val2.Location = New System.Drawing.Point(180, 19)
+        Me.maineme_chi_edu_ele_school_val2.Name = "maineme_chi_edu_ele_school_val2"
+        Me.maineme_chi_edu_ele_school_val2.Size = New System.Drawing.Size(58, 19)
+        Me.maineme_chi_edu_ele_school_val2.TabIndex = 0
+        '
+        'maineme_chi_edu_kind_school_val2
+        '
+        Me.maineme_chi_edu_kind_school_val2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_2BindingSource, "kind_school_val", True))
+        Me.maineme_chi_edu_kind_school_val2.Location = New System.Drawing.Point(70, 19)
+        Me.maineme_chi_edu_kind_school_val2.Name = "maineme_chi_edu_kind_school_val2"
+        Me.maineme_chi_edu_kind_school_val2.Size = New System.Drawing.Size(58, 19)
+        Me.maineme_chi_edu_kind_school_val2.TabIndex = 1
+        '
+        'maineme_chi_edu_colleges_val_label2
+        '
+        Me.maineme_chi_edu_colleges_val_label2.AutoSize = True
+        Me.maineme_chi_edu_colleges_val_label2.Location = New System.Drawing.Point(620, 3)
+        Me.maineme_chi_edu_colleges_val_label2.Name = "maineme_chi_edu_colleges_val_label2"
+        Me.maineme_chi_edu_colleges_val_label2.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_colleges_val_label2.TabIndex = 2
+        Me.maineme_chi_edu_colleges_val_label2.Text = "大学等"
+        '
+        'maineme_chi_edu_college_val_det_btn2
+        '
+        Me.maineme_chi_edu_college_val_det_btn2.Location = New System.Drawing.Point(570, 18)
+        Me.maineme_chi_edu_college_val_det_btn2.Name = "maineme_chi_edu_college_val_det_btn2"
+        Me.maineme_chi_edu_college_val_det_btn2.Size = New System.Drawing.Size(40, 21)
+        Me.maineme_chi_edu_college_val_det_btn2.TabIndex = 3
+        Me.maineme_chi_edu_college_val_det_btn2.Text = "詳細"
+        Me.maineme_chi_edu_college_val_det_btn2.UseVisualStyleBackColor = True
+        '
+        'maineme_chi_edu_college_val_label2
+        '
+        Me.maineme_chi_edu_college_val_label2.AutoSize = True
+        Me.maineme_chi_edu_college_val_label2.Location = New System.Drawing.Point(510, 3)
+        Me.maineme_chi_edu_college_val_label2.Name = "maineme_chi_edu_college_val_label2"
+        Me.maineme_chi_edu_college_val_label2.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_college_val_label2.TabIndex = 4
+        Me.maineme_chi_edu_college_val_label2.Text = "大学"
+        '
+        'maineme_chi_edu_high_val_det_btn2
+        '
+        Me.maineme_chi_edu_high_val_det_btn2.Location = New System.Drawing.Point(460, 18)
+        Me.maineme_chi_edu_high_val_det_btn2.Name = "maineme_chi_edu_high_val_det_btn2"
+        Me.maineme_chi_edu_high_val_det_btn2.Size = New System.Drawing.Size(40, 21)
+        Me.maineme_chi_edu_high_val_det_btn2.TabIndex = 5
+        Me.maineme_chi_edu_high_val_det_btn2.Text = "詳細"
+        Me.maineme_chi_edu_high_val_det_btn2.UseVisualStyleBackColor = True
+        '
+        'maineme_chi_edu_high_val_label2
+        '
+        Me.maineme_chi_edu_high_val_label2.AutoSize = True
+        Me.maineme_chi_edu_high_val_label2.Location = New System.Drawing.Point(400, 3)
+        Me.maineme_chi_edu_high_val_label2.Name = "maineme_chi_edu_high_val_label2"
+        Me.maineme_chi_edu_high_val_label2.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_high_val_label2.TabIndex = 6
+        Me.maineme_chi_edu_high_val_label2.Text = "高校"
+        '
+        'maineme_chi_edu_mid_val_det_btn2
+        '
+        Me.maineme_chi_edu_mid_val_det_btn2.Location = New System.Drawing.Point(350, 18)
+        Me.maineme_chi_edu_mid_val_det_btn2.Name = "maineme_chi_edu_mid_val_det_btn2"
+        Me.maineme_chi_edu_mid_val_det_btn2.Size = New System.Drawing.Size(40, 21)
+        Me.maineme_chi_edu_mid_val_det_btn2.TabIndex = 7
+        Me.maineme_chi_edu_mid_val_det_btn2.Text = "詳細"
+        Me.maineme_chi_edu_mid_val_det_btn2.UseVisualStyleBackColor = True
+        '
+        'maineme_chi_edu_mid_val_label2
+        '
+        Me.maineme_chi_edu_mid_val_label2.AutoSize = True
+        Me.maineme_chi_edu_mid_val_label2.Location = New System.Drawing.Point(290, 3)
+        Me.maineme_chi_edu_mid_val_label2.Name = "maineme_chi_edu_mid_val_label2"
+        Me.maineme_chi_edu_mid_val_label2.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_mid_val_label2.TabIndex = 8
+        Me.maineme_chi_edu_mid_val_label2.Text = "中学校"
+        '
+        'maineme_chi_edu_ele_val_det_btn2
+        '
+        Me.maineme_chi_edu_ele_val_det_btn2.Location = New System.Drawing.Point(240, 18)
+        Me.maineme_chi_edu_ele_val_det_btn2.Name = "maineme_chi_edu_ele_val_det_btn2"
+        Me.maineme_chi_edu_ele_val_det_btn2.Size = New System.Drawing.Size(40, 21)
+        Me.maineme_chi_edu_ele_val_det_btn2.TabIndex = 9
+        Me.maineme_chi_edu_ele_val_det_btn2.Text = "詳細"
+        Me.maineme_chi_edu_ele_val_det_btn2.UseVisualStyleBackColor = True
+        '
+        'maineme_chi_edu_ele_val_label2
+        '
+        Me.maineme_chi_edu_ele_val_label2.AutoSize = True
+        Me.maineme_chi_edu_ele_val_label2.Location = New System.Drawing.Point(180, 3)
+        Me.maineme_chi_edu_ele_val_label2.Name = "maineme_chi_edu_ele_val_label2"
+        Me.maineme_chi_edu_ele_val_label2.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_ele_val_label2.TabIndex = 10
+        Me.maineme_chi_edu_ele_val_label2.Text = "小学校"
+        '
+        'maineme_chi_edu_kind_val_det_btn2
+        '
+        Me.maineme_chi_edu_kind_val_det_btn2.Location = New System.Drawing.Point(130, 18)
+        Me.maineme_chi_edu_kind_val_det_btn2.Name = "maineme_chi_edu_kind_val_det_btn2"
+        Me.maineme_chi_edu_kind_val_det_btn2.Size = New System.Drawing.Size(40, 21)
+        Me.maineme_chi_edu_kind_val_det_btn2.TabIndex = 11
+        Me.maineme_chi_edu_kind_val_det_btn2.Text = "詳細"
+        Me.maineme_chi_edu_kind_val_det_btn2.UseVisualStyleBackColor = True
+        '
+        'maineme_chi_edu_kind_val_label2
+        '
+        Me.maineme_chi_edu_kind_val_label2.AutoSize = True
+        Me.maineme_chi_edu_kind_val_label2.Location = New System.Drawing.Point(70, 3)
+        Me.maineme_chi_edu_kind_val_label2.Name = "maineme_chi_edu_kind_val_label2"
+        Me.maineme_chi_edu_kind_val_label2.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_kind_val_label2.TabIndex = 12
+        Me.maineme_chi_edu_kind_val_label2.Text = "幼稚園"
+        '
+        'maineme_chi_edu_school_val_label2
+        '
+        Me.maineme_chi_edu_school_val_label2.AutoSize = True
+        Me.maineme_chi_edu_school_val_label2.Location = New System.Drawing.Point(5, 24)
+        Me.maineme_chi_edu_school_val_label2.Name = "maineme_chi_edu_school_val_label2"
+        Me.maineme_chi_edu_school_val_label2.Size = New System.Drawing.Size(60, 12)
+        Me.maineme_chi_edu_school_val_label2.TabIndex = 13
+        Me.maineme_chi_edu_school_val_label2.Text = "教育費"
+        '
+        'maineme_chi_edu_mid_school_val2
+        '
+        Me.maineme_chi_edu_mid_school_val2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_2BindingSource, "mid_school_val", True))
+        Me.maineme_chi_edu_mid_school_val2.Location = New System.Drawing.Point(290, 19)
+        Me.maineme_chi_edu_mid_school_val2.Name = "maineme_chi_edu_mid_school_val2"
+        Me.maineme_chi_edu_mid_school_val2.Size = New System.Drawing.Size(58, 19)
+        Me.maineme_chi_edu_mid_school_val2.TabIndex = 14
+        '
+        'maineme_chi_edu_high_school_val2
+        '
+        Me.maineme_chi_edu_high_school_val2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_2BindingSource, "high_school_val", True))
+        Me.maineme_chi_edu_high_school_val2.Location = New System.Drawing.Point(400, 19)
+        Me.maineme_chi_edu_high_school_val2.Name = "maineme_chi_edu_high_school_val2"
+        Me.maineme_chi_edu_high_school_val2.Size = New System.Drawing.Size(58, 19)
+        Me.maineme_chi_edu_high_school_val2.TabIndex = 15
+        '
+        'maineme_chi_edu_college_school_val2
+        '
+        Me.maineme_chi_edu_college_school_val2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_2BindingSource, "univ_school_val", True))
+        Me.maineme_chi_edu_college_school_val2.Location = New System.Drawing.Point(510, 19)
+        Me.maineme_chi_edu_college_school_val2.Name = "maineme_chi_edu_college_school_val2"
+        Me.maineme_chi_edu_college_school_val2.Size = New System.Drawing.Size(58, 19)
+        Me.maineme_chi_edu_college_school_val2.TabIndex = 16
+        '
+        'maineme_chi_edu_school_test_val_btn2
+        '
+        Me.maineme_chi_edu_school_test_val_btn2.Location = New System.Drawing.Point(620, 17)
+        Me.maineme_chi_edu_school_test_val_btn2.Name = "maineme_chi_edu_school_test_val_btn2"
+        Me.maineme_chi_edu_school_test_val_btn2.Size = New System.Drawing.Size(100, 23)
+        Me.maineme_chi_edu_school_test_val_btn2.TabIndex = 17
+        Me.maineme_chi_edu_school_test_val_btn2.Text = "教育費参考資料"
+        Me.maineme_chi_edu_school_test_val_btn2.UseVisualStyleBackColor = True
+        '
+        'maineme_chi_edu_school_type_panel2
+        '
+        Me.maineme_chi_edu_school_type_panel2.Controls.Add(Me.maineme_chi_edu_area_mno2)
+        Me.maineme_chi_edu_school_type_panel2.Controls.Add(Me.maineme_chi_edu_area_label2)
+        Me.maineme_chi_edu_school_type_panel2.Controls.Add(Me.maineme_chi_edu_study_mno2)
+        Me.maineme_chi_edu_school_type_panel2.Controls.Add(Me.maineme_chi_edu_colleges_label2)
+        Me.maineme_chi_edu_school_type_panel2.Controls.Add(Me.maineme_chi_edu_college_mno2)
+        Me.maineme_chi_edu_school_type_panel2.Controls.Add(Me.maineme_chi_edu_high_school_mno2)
+        Me.maineme_chi_edu_school_type_panel2.Controls.Add(Me.maineme_chi_edu_mid_school_mno2)
+        Me.maineme_chi_edu_school_type_panel2.Controls.Add(Me.maineme_chi_edu_ele_school_mno2)
+        Me.maineme_chi_edu_school_type_panel2.Controls.Add(Me.maineme_chi_edu_kind_school_mno2)
+        Me.maineme_chi_edu_school_type_panel2.Controls.Add(Me.maineme_chi_edu_school_type_label2)
+        Me.maineme_chi_edu_school_type_panel2.Controls.Add(Me.maineme_chi_edu_college_label2)
+        Me.maineme_chi_edu_school_type_panel2.Controls.Add(Me.maineme_chi_edu_high_school_label2)
+        Me.maineme_chi_edu_school_type_panel2.Controls.Add(Me.maineme_chi_edu_mid_school_label2)
+        Me.maineme_chi_edu_school_type_panel2.Controls.Add(Me.maineme_chi_edu_ele_school_label2)
+        Me.maineme_chi_edu_school_type_panel2.Controls.Add(Me.maineme_chi_edu_kind_school_label2)
+        Me.maineme_chi_edu_school_type_panel2.Location = New System.Drawing.Point(3, 26)
+        Me.maineme_chi_edu_school_type_panel2.Name = "maineme_chi_edu_school_type_panel2"
+        Me.maineme_chi_edu_school_type_panel2.Size = New System.Drawing.Size(947, 46)
+        Me.maineme_chi_edu_school_type_panel2.TabIndex = 10
+        '
+        'maineme_chi_edu_area_mno2
+        '
+        Me.maineme_chi_edu_area_mno2.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_2BindingSource, "area_mno", True))
+        Me.maineme_chi_edu_area_mno2.DataSource = Me.Areamst11BindingSource
+        Me.maineme_chi_edu_area_mno2.DisplayMember = "area_name"
+        Me.maineme_chi_edu_area_mno2.FormattingEnabled = True
+        Me.maineme_chi_edu_area_mno2.Location = New System.Drawing.Point(730, 19)
+        Me.maineme_chi_edu_area_mno2.Name = "maineme_chi_edu_area_mno2"
+        Me.maineme_chi_edu_area_mno2.Size = New System.Drawing.Size(100, 20)
+        Me.maineme_chi_edu_area_mno2.TabIndex = 0
+        Me.maineme_chi_edu_area_mno2.ValueMember = "area_name"
+        '
+        'maineme_chi_edu_area_label2
+        '
+        Me.maineme_chi_edu_area_label2.AutoSize = True
+        Me.maineme_chi_edu_area_label2.Location = New System.Drawing.Point(730, 3)
+        Me.maineme_chi_edu_area_label2.Name = "maineme_chi_edu_area_label2"
+        Me.maineme_chi_edu_area_label2.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_area_label2.TabIndex = 1
+        Me.maineme_chi_edu_area_label2.Text = "住まい"
+        '
+        'maineme_chi_edu_study_mno2
+        '
+        Me.maineme_chi_edu_study_mno2.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_2BindingSource, "study_mno", True))
+        Me.maineme_chi_edu_study_mno2.DataSource = Me.Studymst11BindingSource
+        Me.maineme_chi_edu_study_mno2.DisplayMember = "study_name"
+        Me.maineme_chi_edu_study_mno2.FormattingEnabled = True
+        Me.maineme_chi_edu_study_mno2.Location = New System.Drawing.Point(620, 19)
+        Me.maineme_chi_edu_study_mno2.Name = "maineme_chi_edu_study_mno2"
+        Me.maineme_chi_edu_study_mno2.Size = New System.Drawing.Size(100, 20)
+        Me.maineme_chi_edu_study_mno2.TabIndex = 2
+        Me.maineme_chi_edu_study_mno2.ValueMember = "study_name"
+        '
+        'maineme_chi_edu_colleges_label2
+        '
+        Me.maineme_chi_edu_colleges_label2.AutoSize = True
+        Me.maineme_chi_edu_colleges_label2.Location = New System.Drawing.Point(620, 3)
+        Me.maineme_chi_edu_colleges_label2.Name = "maineme_chi_edu_colleges_label2"
+        Me.maineme_chi_edu_colleges_label2.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_colleges_label2.TabIndex = 3
+        Me.maineme_chi_edu_colleges_label2.Text = "学部"
+        '
+        'maineme_chi_edu_college_mno2
+        '
+        Me.maineme_chi_edu_college_mno2.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_2BindingSource, "collenge_mno", True))
+        Me.maineme_chi_edu_college_mno2.DataSource = Me.Collengemst11BindingSource
+        Me.maineme_chi_edu_college_mno2.DisplayMember = "collenge_name"
+        Me.maineme_chi_edu_college_mno2.FormattingEnabled = True
+        Me.maineme_chi_edu_college_mno2.Location = New System.Drawing.Point(510, 19)
+        Me.maineme_chi_edu_college_mno2.Name = "maineme_chi_edu_college_mno2"
+        Me.maineme_chi_edu_college_mno2.Size = New System.Drawing.Size(100, 20)
+        Me.maineme_chi_edu_college_mno2.TabIndex = 4
+        Me.maineme_chi_edu_college_mno2.ValueMember = "collenge_name"
+        '
+        'maineme_chi_edu_high_school_mno2
+        '
+        Me.maineme_chi_edu_high_school_mno2.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_2BindingSource, "high_school_mno", True))
+        Me.maineme_chi_edu_high_school_mno2.DataSource = Me.Schoolmstme1BindingSource
+        Me.maineme_chi_edu_high_school_mno2.DisplayMember = "school_name"
+        Me.maineme_chi_edu_high_school_mno2.FormattingEnabled = True
+        Me.maineme_chi_edu_high_school_mno2.Location = New System.Drawing.Point(400, 19)
+        Me.maineme_chi_edu_high_school_mno2.Name = "maineme_chi_edu_high_school_mno2"
+        Me.maineme_chi_edu_high_school_mno2.Size = New System.Drawing.Size(100, 20)
+        Me.maineme_chi_edu_high_school_mno2.TabIndex = 5
+        Me.maineme_chi_edu_high_school_mno2.ValueMember = "school_name"
+        '
+        'maineme_chi_edu_mid_school_mno2
+        '
+        Me.maineme_chi_edu_mid_school_mno2.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_2BindingSource, "mid_school_mno", True))
+        Me.maineme_chi_edu_mid_school_mno2.DataSource = Me.Schoolmstme11BindingSource
+        Me.maineme_chi_edu_mid_school_mno2.DisplayMember = "school_name"
+        Me.maineme_chi_edu_mid_school_mno2.FormattingEnabled = True
+        Me.maineme_chi_edu_mid_school_mno2.Location = New System.Drawing.Point(290, 19)
+        Me.maineme_chi_edu_mid_school_mno2.Name = "maineme_chi_edu_mid_school_mno2"
+        Me.maineme_chi_edu_mid_school_mno2.Size = New System.Drawing.Size(100, 20)
+        Me.maineme_chi_edu_mid_school_mno2.TabIndex = 6
+        Me.maineme_chi_edu_mid_school_mno2.ValueMember = "school_name"
+        '
+        'maineme_chi_edu_ele_school_mno2
+        '
+        Me.maineme_chi_edu_ele_school_mno2.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_2BindingSource, "ele_school_mno", True))
+        Me.maineme_chi_edu_ele_school_mno2.DataSource = Me.Schoolmstme12BindingSource
+        Me.maineme_chi_edu_ele_school_mno2.DisplayMember = "school_name"
+        Me.maineme_chi_edu_ele_school_mno2.FormattingEnabled = True
+        Me.maineme_chi_edu_ele_school_mno2.Location = New System.Drawing.Point(180, 19)
+        Me.maineme_chi_edu_ele_school_mno2.Name = "maineme_chi_edu_ele_school_mno2"
+        Me.maineme_chi_edu_ele_school_mno2.Size = New System.Drawing.Size(100, 20)
+        Me.maineme_chi_edu_ele_school_mno2.TabIndex = 7
+        Me.maineme_chi_edu_ele_school_mno2.ValueMember = "school_name"
+        '
+        'maineme_chi_edu_kind_school_mno2
+        '
+        Me.maineme_chi_edu_kind_school_mno2.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Eme_chi_edu_tbl1_2BindingSource, "kind_school_mno", True))
+        Me.maineme_chi_edu_kind_school_mno2.DataSource = Me.Schoolmstme13BindingSource
+        Me.maineme_chi_edu_kind_school_mno2.DisplayMember = "school_name"
+        Me.maineme_chi_edu_kind_school_mno2.FormattingEnabled = True
+        Me.maineme_chi_edu_kind_school_mno2.Location = New System.Drawing.Point(70, 19)
+        Me.maineme_chi_edu_kind_school_mno2.Name = "maineme_chi_edu_kind_school_mno2"
+        Me.maineme_chi_edu_kind_school_mno2.Size = New System.Drawing.Size(100, 20)
+        Me.maineme_chi_edu_kind_school_mno2.TabIndex = 8
+        Me.maineme_chi_edu_kind_school_mno2.ValueMember = "school_name"
+        '
+        'maineme_chi_edu_school_type_label2
+        '
+        Me.maineme_chi_edu_school_type_label2.AutoSize = True
+        Me.maineme_chi_edu_school_type_label2.Location = New System.Drawing.Point(5, 24)
+        Me.maineme_chi_edu_school_type_label2.Name = "maineme_chi_edu_school_type_label2"
+        Me.maineme_chi_edu_school_type_label2.Size = New System.Drawing.Size(60, 12)
+        Me.maineme_chi_edu_school_type_label2.TabIndex = 9
+        Me.maineme_chi_edu_school_type_label2.Text = "学校種別"
+        '
+        'maineme_chi_edu_college_label2
+        '
+        Me.maineme_chi_edu_college_label2.AutoSize = True
+        Me.maineme_chi_edu_college_label2.Location = New System.Drawing.Point(510, 3)
+        Me.maineme_chi_edu_college_label2.Name = "maineme_chi_edu_college_label2"
+        Me.maineme_chi_edu_college_label2.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_college_label2.TabIndex = 10
+        Me.maineme_chi_edu_college_label2.Text = "大学"
+        '
+        'maineme_chi_edu_high_school_label2
+        '
+        Me.maineme_chi_edu_high_school_label2.AutoSize = True
+        Me.maineme_chi_edu_high_school_label2.Location = New System.Drawing.Point(400, 3)
+        Me.maineme_chi_edu_high_school_label2.Name = "maineme_chi_edu_high_school_label2"
+        Me.maineme_chi_edu_high_school_label2.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_high_school_label2.TabIndex = 11
+        Me.maineme_chi_edu_high_school_label2.Text = "高校"
+        '
+        'maineme_chi_edu_mid_school_label2
+        '
+        Me.maineme_chi_edu_mid_school_label2.AutoSize = True
+        Me.maineme_chi_edu_mid_school_label2.Location = New System.Drawing.Point(290, 3)
+        Me.maineme_chi_edu_mid_school_label2.Name = "maineme_chi_edu_mid_school_label2"
+        Me.maineme_chi_edu_mid_school_label2.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_mid_school_label2.TabIndex = 12
+        Me.maineme_chi_edu_mid_school_label2.Text = "中学校"
+        '
+        'maineme_chi_edu_ele_school_label2
+        '
+        Me.maineme_chi_edu_ele_school_label2.AutoSize = True
+        Me.maineme_chi_edu_ele_school_label2.Location = New System.Drawing.Point(180, 3)
+        Me.maineme_chi_edu_ele_school_label2.Name = "maineme_chi_edu_ele_school_label2"
+        Me.maineme_chi_edu_ele_school_label2.Size = New System.Drawing.Size(100, 12)
+        Me.maineme_chi_edu_ele_school_label2.TabIndex = 13
+        Me.maineme_chi_edu_ele_school_label2.Text = "小学校"
     End Sub
 
 End Class
