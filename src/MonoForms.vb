@@ -10,6 +10,11 @@ Module MonoForms
     '各フォームで最後にフォーカスを受けた、データに結び付いた入力欄
     Private ReadOnly entered As New Dictionary(Of Form, Control)
 
+    Private ReadOnly eventsProperty As Reflection.PropertyInfo = GetType(System.ComponentModel.Component).GetProperty("Events", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+    Private ReadOnly cellEndEditKey As Object = GetType(DataGridView).GetField("CellEndEditEvent", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static)?.GetValue(Nothing)
+    Private ReadOnly newRowEditing As Reflection.FieldInfo = GetType(DataGridView).GetField("new_row_editing", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+    Private ReadOnly defaultValuesNeeded As Reflection.MethodInfo = GetType(DataGridView).GetMethod("OnDefaultValuesNeeded", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+
     Public Sub Adjust(ByVal form As Form, Optional ByVal parent As Control = Nothing)
         If parent Is Nothing Then AddHandler form.Disposed, Sub(sender As Object, e As EventArgs) entered.Remove(form)
         For Each c As Control In If(parent, form).Controls
@@ -33,6 +38,49 @@ Module MonoForms
                         End If
                     End Sub
                 AddHandler grid.Enter, Sub(sender As Object, e As EventArgs) If hidden Then hidden = False : grid.AllowUserToAddRows = True
+                '追加用の行に入った時、Mono は DefaultValuesNeeded を起こさず、行を二つ足して先の空の行を確定してしまう。
+                '.NET と同じく入った行に既定値を入れ、空のまま確定した行は保存しない（次の読込で消える）
+                Dim blank As New HashSet(Of DataRow)
+                AddHandler grid.UserAddedRow,
+                    Sub(sender As Object, e As DataGridViewRowEventArgs)
+                        If grid.CurrentRow Is Nothing Then Exit Sub
+                        defaultValuesNeeded.Invoke(grid, New Object() {New DataGridViewRowEventArgs(grid.CurrentRow)})
+                        Dim current As DataRowView = TryCast(grid.CurrentRow.DataBoundItem, DataRowView)
+                        For Each v As DataRowView In bs.List.OfType(Of DataRowView).ToList()
+                            If (current Is Nothing OrElse v.Row IsNot current.Row) AndAlso v.Row.RowState = DataRowState.Added AndAlso
+                                v.Row.Table.Columns.Cast(Of DataColumn).All(Function(col) col.AutoIncrement OrElse v.Row(col).Equals(col.DefaultValue)) Then
+                                v.Row.AcceptChanges()
+                                blank.Add(v.Row)
+                            End If
+                        Next
+                    End Sub
+                'Mono は CellEndEdit の後も編集を終える処理を続けるので、そこで一覧を読み直す（CellEndEdit で保存して Fill
+                'する）と消えた行を使って落ちる。フォームの CellEndEdit は編集を終えてから呼び、読み直した後、選んでいた
+                'セルに戻す
+                Dim events As System.ComponentModel.EventHandlerList = CType(eventsProperty.GetValue(grid, Nothing), System.ComponentModel.EventHandlerList)
+                Dim endEdit As DataGridViewCellEventHandler = If(cellEndEditKey Is Nothing, Nothing, TryCast(events(cellEndEditKey), DataGridViewCellEventHandler))
+                If endEdit IsNot Nothing Then
+                    events.RemoveHandler(cellEndEditKey, endEdit)
+                    AddHandler grid.CellEndEdit,
+                        Sub(sender As Object, e As DataGridViewCellEventArgs)
+                            Dim afterEdit As MethodInvoker =
+                                Sub()
+                                    Dim cell As DataGridViewCell = grid.CurrentCell
+                                    Dim x As Integer = If(cell Is Nothing, -1, cell.ColumnIndex)
+                                    Dim y As Integer = If(cell Is Nothing OrElse cell.RowIndex = grid.NewRowIndex, -1, cell.RowIndex)
+                                    '空のまま確定した行は読み直すと消えるので、その分上に戻す
+                                    If y > 0 Then y -= grid.Rows.Cast(Of DataGridViewRow).Take(y).Count(Function(r) TypeOf r.DataBoundItem Is DataRowView AndAlso blank.Contains(CType(r.DataBoundItem, DataRowView).Row))
+                                    blank.Clear()
+                                    Dim add As Boolean = grid.AllowUserToAddRows
+                                    grid.AllowUserToAddRows = False
+                                    endEdit(sender, e)
+                                    newRowEditing?.SetValue(grid, False)
+                                    grid.AllowUserToAddRows = add
+                                    If x >= 0 AndAlso y >= 0 AndAlso y < grid.RowCount AndAlso y <> grid.NewRowIndex Then grid.CurrentCell = grid(x, y)
+                                End Sub
+                            If form.IsHandleCreated Then form.BeginInvoke(afterEdit) Else afterEdit()
+                        End Sub
+                End If
             End If
             If c.DataBindings.Count > 0 Then
                 Dim input As Control = c
