@@ -2,6 +2,8 @@
 ''' Mono の Windows フォームで、.NET と振る舞いが違う所を合わせる。各フォームの Load から Adjust を呼ぶ。
 ''' ・DataGridView は、一覧が空の時に行が入ると、最初の行の代わりに追加用の行を選んで新しい行を作り、読み込んだ
 '''   行を表示しない。空になった一覧に最初の行が入るまでは追加用の行を隠す。
+''' ・DataGridView の追加用の行に入っても DefaultValuesNeeded が起きず、空の行が一つ余計に確定する。また CellEndEdit の後も
+'''   編集を終える処理が続くので、CellEndEdit で一覧を読み直すと落ちる。
 ''' ・ContainerControl.Validate は何もしないので、.NET と同じく、フォーカスを離れる入力欄の値をデータに書き込む
 '''   Validate を用意する（フォームの Validate から呼ぶ）。
 ''' </summary>
