@@ -1192,6 +1192,7 @@ Partial Public Class Form1
     Private Sub surpen_fai_datalist1_DefaultValuesNeeded(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles surpen_fai_datalist1.DefaultValuesNeeded
         e.Row.Cells("surpenfai_family_no_colum1").Value = plan_sel_family_no.Text
         e.Row.Cells("surpenfai_fami_pat_no_colum1").Value = sel_fami_pat_no.Text
+        e.Row.Cells("surpenfai_surpen_fai_no_colum1").Value = 1
     End Sub
 
     Private Sub surpen_fai_datalist1_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles surpen_fai_datalist1.CellEndEdit
@@ -1245,6 +1246,7 @@ Partial Public Class Form1
     Private Sub surpen_fai_datalist2_DefaultValuesNeeded(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles surpen_fai_datalist2.DefaultValuesNeeded
         e.Row.Cells("surpenfai_family_no_colum2").Value = plan_sel_family_no.Text
         e.Row.Cells("surpenfai_fami_pat_no_colum2").Value = sel_fami_pat_no.Text
+        e.Row.Cells("surpenfai_surpen_fai_no_colum2").Value = 2
     End Sub
 
     Private Sub surpen_fai_datalist2_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles surpen_fai_datalist2.CellEndEdit
