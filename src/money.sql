@@ -1978,6 +1978,19 @@ INSERT INTO arrd_found_tbl (family_no, fami_pat_no, emergency_pat_no, death_arr_
     (1, 5, 3, 0, 0, 0, 0, 0),
     (1, 5, 4, 0, 0, 0, 0, 0);
 
+-- company benefits (企業手当て) of the client (1) and the spouse (2) in each pattern
+INSERT INTO bus_bene_tbl (family_no, fami_pat_no, bus_bene_no, death_retire_20, death_retire_30, death_retire_40, death_retire_50, bedrid_yea_val, bedrid_bene_year) VALUES
+    (1, 1, 1, 0, 0, 0, 0, 0, 0),
+    (1, 1, 2, 0, 0, 0, 0, 0, 0),
+    (1, 2, 1, 0, 0, 0, 0, 0, 0),
+    (1, 2, 2, 0, 0, 0, 0, 0, 0),
+    (1, 3, 1, 0, 0, 0, 0, 0, 0),
+    (1, 3, 2, 0, 0, 0, 0, 0, 0),
+    (1, 4, 1, 0, 0, 0, 0, 0, 0),
+    (1, 4, 2, 0, 0, 0, 0, 0, 0),
+    (1, 5, 1, 0, 0, 0, 0, 0, 0),
+    (1, 5, 2, 0, 0, 0, 0, 0, 0);
+
 -- growth rates (percent) per pattern
 INSERT INTO increase_budget_pay_tbl (family_no, fami_pat_no, payment_up_per, housing_up_per, education_up_per, durable_goods_ip_per, leisure_up_per, detha_arrd_up_per, disp_up_per) VALUES
     (1, 1, 0, 0, 0, 0, 0, 0, 0),
