@@ -1,4 +1,4 @@
-''' <summary>
+﻿''' <summary>
 ''' Mono の Windows フォームで、.NET と振る舞いが違う所を合わせる。各フォームの Load から Adjust を呼ぶ。
 ''' ・DataGridView は、一覧が空の時に行が入ると、最初の行の代わりに追加用の行を選んで新しい行を作り、読み込んだ
 '''   行を表示しない。空になった一覧に最初の行が入るまでは追加用の行を隠す。
@@ -80,6 +80,8 @@ Module MonoForms
                                     Dim y As Integer = If(cell Is Nothing OrElse cell.RowIndex = grid.NewRowIndex, -1, cell.RowIndex)
                                     '空のまま確定した行は読み直すと消えるので、その分上に戻す
                                     If y > 0 Then y -= grid.Rows.Cast(Of DataGridViewRow).Take(y).Count(Function(r) TypeOf r.DataBoundItem Is DataRowView AndAlso blank.Contains(CType(r.DataBoundItem, DataRowView).Row))
+                                    '空の行にフォームが書いた値（.NET では入った行に書く値。住宅の「現在のまま」など）も保存しない
+                                    For Each r As DataRow In blank.Where(Function(b) b.RowState = DataRowState.Modified).ToList() : r.AcceptChanges() : Next
                                     blank.Clear()
                                     Dim add As Boolean = grid.AllowUserToAddRows
                                     grid.AllowUserToAddRows = False

@@ -1,0 +1,288 @@
+Imports System.Data.SqlServerCe
+Imports System.Reflection
+Imports App = MONEY_BALANCE_PLANNING.My
+
+''' <summary>
+''' Form1 のお子様の教育（J18・J19・J26）、援助・年金・企業手当て（J21）、もしもの時（J23）、四つのシナリオの今後と
+''' お子様（J24・J25）。Form2 の「編集」と同じく家族1・パターン1で Form1 を開き、利用者のように入力して表を読む。
+''' </summary>
+Public Class Form1JobsBTests
+    Implements IDisposable
+
+    Public Sub New()
+        FreshDb()
+        AutoCloseMessages()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            f.Dispose()
+        Next
+    End Sub
+
+    Private Shared Sub Exec(ByVal sql As String)
+        Using conn As New SqlCeConnection(App.MySettings.Default.moneyConnectionString)
+            conn.Open()
+            Using cmd As New SqlCeCommand(sql, conn)
+                cmd.ExecuteNonQuery()
+            End Using
+        End Using
+    End Sub
+
+    Private Shared Function Scalar(ByVal sql As String) As Object
+        Using conn As New SqlCeConnection(App.MySettings.Default.moneyConnectionString)
+            conn.Open()
+            Using cmd As New SqlCeCommand(sql, conn)
+                Return cmd.ExecuteScalar()
+            End Using
+        End Using
+    End Function
+
+    'Form2 の「編集」と同じ値で開く
+    Private Shared Function OpenForm1() As Form1
+        Dim f As New Form1()
+        f.plan_sel_family_no.Text = "1"
+        f.sel_fami_pat_no.Text = "1"
+        f.Show()
+        Application.DoEvents()
+        Return f
+    End Function
+
+    Private Shared Sub SelectTab(ByVal f As Form1, ByVal tab As TabPage)
+        f.main_program_tabcontrol.SelectedTab = tab
+        Application.DoEvents()
+    End Sub
+
+    '家族構成に子供を入れておく（家族構成の保存は J12）
+    Private Shared Sub AddChild(ByVal no As Integer, ByVal name As String, ByVal relation As String, ByVal birthday As String, ByVal age As Integer)
+        Exec("INSERT INTO fam_stru_tbl (family_no, fami_pat_no, fam_stru_no, fam_name, relation_mno, fam_birthday, sex_mno, age) VALUES (1, 1, " & no & ", '" & name & "', '" & relation & "', '" & birthday & "', '男', " & age & ")")
+    End Sub
+
+    'セルを選んで入力し、隣のセルへ移る（利用者と同じく、追加用の行に入ってから値を入れる）
+    Private Shared Sub TypeCell(ByVal g As DataGridView, ByVal prop As String, ByVal row As Integer, ByVal text As String)
+        Dim col As Integer = g.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.DataPropertyName = prop).Index
+        g.Focus()
+        g.CurrentCell = g(col, row)
+        Application.DoEvents()
+        If g.CurrentCell.ColumnIndex <> col Then g.CurrentCell = g(col, g.CurrentCell.RowIndex)
+        g.BeginEdit(True)
+        g.EditingControl.Text = text
+        Dim other As DataGridViewColumn = g.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.Visible AndAlso c.Index <> col)
+        g.CurrentCell = g(other.Index, g.CurrentCell.RowIndex)
+        Application.DoEvents()
+    End Sub
+
+    '入力欄に入れて、次の入力欄へ移る
+    Private Shared Sub Type(ByVal box As Control, ByVal text As String, ByVal [next] As Control)
+        box.Focus()
+        Application.DoEvents()
+        box.Text = text
+        [next].Focus()
+        Application.DoEvents()
+    End Sub
+
+    'コンボで選んで、次の入力欄へ移る
+    Private Shared Sub Choose(ByVal combo As ComboBox, ByVal text As String, ByVal [next] As Control)
+        combo.Focus()
+        Application.DoEvents()
+        combo.SelectedIndex = combo.FindStringExact(text)
+        [next].Focus()
+        Application.DoEvents()
+    End Sub
+
+    '家族構成の子供の行の年齢を入れ直す（学年の更新 sch_status_up。子供の教育の行ができる）
+    Private Shared Sub EnterAge(ByVal f As Form1, ByVal row As Integer, ByVal age As String)
+        SelectTab(f, f.profile_tab)
+        TypeCell(f.profile_family_datalist, "age", row, age)
+    End Sub
+
+    <Fact>
+    Public Sub J18_school_choices_of_each_child_are_stored()
+        AddChild(2, "山田 一郎", "子供１", "2015/06/10", 8)
+        AddChild(3, "山田 花子", "子供２", "2019/05/01", 4)
+        Dim f = OpenForm1()
+        EnterAge(f, 1, "8")
+        EnterAge(f, 2, "4")
+        Assert.Equal("小学校", Scalar("SELECT sch_status_mno FROM child_edu_tbl WHERE child_edu_no = 1"))
+        Assert.Equal(2, CInt(Scalar("SELECT sch_status_grade FROM child_edu_tbl WHERE child_edu_no = 1")))
+        Assert.Equal("山田 花子", Scalar("SELECT child_edu_fs_no FROM child_edu_tbl WHERE child_edu_no = 2"))
+
+        SelectTab(f, f.child_lifeeve_tab)
+        Assert.True(f.chi_edu1.Visible)
+        Assert.True(f.chi_edu2.Visible)
+        Assert.False(f.chi_edu3.Visible)
+        Choose(f.chi_edu_ele_school_mno1, "私立", f.chi_edu_mid_school_mno1)
+        Choose(f.chi_edu_college_mno2, "私立", f.chi_edu_study_mno2)
+        Choose(f.chi_edu_study_mno2, "理系", f.chi_edu_area_mno2)
+
+        Assert.Equal("私立", Scalar("SELECT ele_school_mno FROM child_edu_tbl WHERE child_edu_no = 1"))
+        Assert.Equal("公立", Scalar("SELECT mid_school_mno FROM child_edu_tbl WHERE child_edu_no = 1"))
+        Assert.Equal("私立", Scalar("SELECT collenge_mno FROM child_edu_tbl WHERE child_edu_no = 2"))
+        Assert.Equal("理系", Scalar("SELECT study_mno FROM child_edu_tbl WHERE child_edu_no = 2"))
+        Assert.Empty(Messages)
+    End Sub
+
+    <Fact>
+    Public Sub J19_child_education_cost_is_split_over_the_years_with_totals()
+        AddChild(2, "山田 一郎", "子供１", "2015/06/10", 8)
+        Exec("UPDATE increase_budget_pay_tbl SET education_up_per = 2 WHERE family_no = 1 AND fami_pat_no = 1")
+        Dim f = OpenForm1()
+        EnterAge(f, 1, "8")
+        SelectTab(f, f.child_lifeeve_tab)
+
+        '小学校2年：残り5年に 1,200,000 を割り、2年目から毎年 2% 上がる
+        Type(f.chi_edu_ele_school_val1, "1200000", f.chi_edu_mid_school_val1)
+
+        Assert.Equal(0, CInt(Scalar("SELECT ele1_val FROM child_edu_tbl WHERE child_edu_no = 1")))
+        Assert.Equal(240000, CInt(Scalar("SELECT ele2_val FROM child_edu_tbl WHERE child_edu_no = 1")))
+        Assert.Equal(240000, CInt(Scalar("SELECT ele6_val FROM child_edu_tbl WHERE child_edu_no = 1")))
+        Assert.Equal(CInt(240000 * 1.02 ^ 4), CInt(Scalar("SELECT ele6_upval FROM child_edu_tbl WHERE child_edu_no = 1")))
+        Dim upall As Integer = CInt(Math.Round(Enumerable.Range(0, 5).Sum(Function(k) 240000 * 1.02 ^ k), 0, MidpointRounding.AwayFromZero))
+        Assert.Equal(1200000, CInt(Scalar("SELECT all_val FROM child_edu_tbl WHERE child_edu_no = 1")))
+        Assert.Equal(upall, CInt(Scalar("SELECT upall_val FROM child_edu_tbl WHERE child_edu_no = 1")))
+        '合計（cals.chi_edu_all_cal）：パターンの教育費と将来の支出
+        Assert.Equal(upall.ToString(), f.chi_edu_all_upval_label1.Text)
+        Assert.Equal(upall, CInt(Scalar("SELECT education_all FROM fam_pat_tbl WHERE family_no = 1 AND fami_pat_no = 1")))
+        Assert.Equal(upall, CInt(Scalar("SELECT future_pay_val FROM future_pay_tbl WHERE family_no = 1 AND fami_pat_no = 1 AND future_pay_no = 3")))
+    End Sub
+
+    <Fact>
+    Public Sub J21_child_support_pensions_and_company_benefits_are_stored()
+        AddChild(2, "山田 一郎", "子供１", "2015/06/10", 8)
+        Dim f = OpenForm1()
+        'お子様への援助
+        SelectTab(f, f.child_lifeeve_tab)
+        TypeCell(f.child_mar_datalist, "hope_aid_val", f.child_mar_datalist.NewRowIndex, "1000000")
+        Assert.Equal(1000000, CInt(Scalar("SELECT hope_aid_val FROM child_mar_tbl WHERE family_no = 1 AND fami_pat_no = 1")))
+
+        SelectTab(f, f.emergency_tab)
+        '障害＆遺族厚生年金：本人（1）と配偶者（2）
+        TypeCell(f.surpen_fai_datalist1, "mon_ave_earn", f.surpen_fai_datalist1.NewRowIndex, "300000")
+        TypeCell(f.surpen_fai_datalist2, "mon_ave_earn", f.surpen_fai_datalist2.NewRowIndex, "200000")
+        Assert.Equal(300000, CInt(Scalar("SELECT mon_ave_earn FROM surpen_fai_tbl WHERE family_no = 1 AND fami_pat_no = 1 AND surpen_fai_no = 1")))
+        Assert.Equal(200000, CInt(Scalar("SELECT mon_ave_earn FROM surpen_fai_tbl WHERE family_no = 1 AND fami_pat_no = 1 AND surpen_fai_no = 2")))
+        Assert.Equal(1, f.surpen_fai_datalist1.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+
+        '企業手当て：本人と配偶者
+        Type(f.Death_retire_20TextBox1, "1000000", f.Death_retire_30TextBox1)
+        Type(f.Bedrid_yea_valTextBox2, "2000000", f.Death_retire_20TextBox2)
+        Assert.Equal(1000000, CInt(Scalar("SELECT death_retire_20 FROM bus_bene_tbl WHERE family_no = 1 AND fami_pat_no = 1 AND bus_bene_no = 1")))
+        Assert.Equal(2000000, CInt(Scalar("SELECT bedrid_yea_val FROM bus_bene_tbl WHERE family_no = 1 AND fami_pat_no = 1 AND bus_bene_no = 2")))
+    End Sub
+
+    <Fact>
+    Public Sub J23_emergency_insurance_loans_and_incomes_are_stored()
+        Dim f = OpenForm1()
+        SelectTab(f, f.emergency_tab)
+        Dim grids = New Object() {
+            New Object() {f.eme_loan_datalist, "annual_pay", "eme_loan_tbl"},
+            New Object() {f.eme_life_ins_datalist, "security_amount", "eme_life_ins_tbl"},
+            New Object() {f.eme_damage_ins_datalist, "security_amount", "eme_damage_ins_tbl"},
+            New Object() {f.eme_re_interd_datalist, "disp_income", "eme_re_interd_tbl"},
+            New Object() {f.eme_tmp_income_datalist, "disp_income", "eme_tmp_income_tbl"},
+            New Object() {f.eme_ano_income_datalist, "disp_income", "eme_ano_income_tbl"}}
+        Dim val As Integer = 100000
+        For Each g As Object() In grids
+            val += 1000
+            Dim grid As DataGridView = g(0)
+            TypeCell(grid, g(1), grid.NewRowIndex, val.ToString())
+            Assert.Equal(val, CInt(Scalar("SELECT " & g(1) & " FROM " & g(2) & " WHERE family_no = 1 AND fami_pat_no = 1")))
+        Next
+        Assert.Empty(Messages)
+    End Sub
+
+    <Fact>
+    Public Sub J24_scenario_house_goods_leisure_and_second_life_are_stored_for_all_four()
+        Dim f = OpenForm1()
+        Dim scenarios = New Object() {
+            New Object() {1, f.maineme_future_lifeeve_tab, f.maineme_house_datalist, f.maineme_durable_goods_datalist, f.maineme_leisure_datalist, f.maineme_second_life_datalist},
+            New Object() {2, f.subeme_future_lifeeve_tab, f.subeme_house_datalist, f.subeme_durable_goods_datalist, f.subeme_leisure_datalist, f.subeme_second_life_datalist},
+            New Object() {3, f.maininc_future_lifeeve_tab, f.maininc_house_datalist, f.maininc_durable_goods_datalist, f.maininc_leisure_datalist, f.maininc_second_life_datalist},
+            New Object() {4, f.subinc_future_lifeeve_tab, f.subinc_house_datalist, f.subinc_durable_goods_datalist, f.subinc_leisure_datalist, f.subinc_second_life_datalist}}
+        For Each s As Object() In scenarios
+            Dim no As Integer = s(0)
+            SelectTab(f, s(1))
+            TypeCell(s(2), "sche_val", DirectCast(s(2), DataGridView).NewRowIndex, (30000000 + no).ToString())
+            TypeCell(s(3), "buy_budget", DirectCast(s(3), DataGridView).NewRowIndex, (300000 + no).ToString())
+            TypeCell(s(4), "buy_budget", DirectCast(s(4), DataGridView).NewRowIndex, (200000 + no).ToString())
+            TypeCell(s(5), "add_liv_cost", DirectCast(s(5), DataGridView).NewRowIndex, (100000 + no).ToString())
+        Next
+        For no As Integer = 1 To 4
+            Dim where As String = " WHERE family_no = 1 AND fami_pat_no = 1 AND emergency_pat_no = " & no
+            Assert.Equal(30000000 + no, CInt(Scalar("SELECT sche_val FROM eme_house_tbl" & where)))
+            Assert.Equal(300000 + no, CInt(Scalar("SELECT buy_budget FROM eme_dura_goods_tbl" & where)))
+            Assert.Equal(200000 + no, CInt(Scalar("SELECT buy_budget FROM eme_leisure_tbl" & where)))
+            Assert.Equal(100000 + no, CInt(Scalar("SELECT add_liv_cost FROM eme_second_life_tbl" & where)))
+        Next
+
+        '耐久消費財・余暇・第2の人生の変更（本人万が一、配偶者万が一、本人就労不能）
+        SelectTab(f, f.subeme_future_lifeeve_tab)
+        Choose(f.subeme_durable_goods_chg_combo, "住み替え", f.subeme_durable_goods_chg)
+        Type(f.subeme_durable_goods_chg, "50000", f.subeme_leisure_chg)
+        Assert.Equal("住み替え", Scalar("SELECT durable_goods_exist FROM emergency_pat_tbl WHERE family_no = 1 AND fami_pat_no = 1 AND emergency_pat_no = 2"))
+        Assert.Equal(50000, CInt(Scalar("SELECT durable_goods_val FROM emergency_pat_tbl WHERE family_no = 1 AND fami_pat_no = 1 AND emergency_pat_no = 2")))
+        Assert.True(IsDBNull(Scalar("SELECT durable_goods_exist FROM emergency_pat_tbl WHERE family_no = 1 AND fami_pat_no = 1 AND emergency_pat_no = 1")))
+        Assert.Empty(Messages)
+    End Sub
+
+    <Fact>
+    Public Sub J25_scenario_child_support_and_death_and_care_funds_are_stored()
+        AddChild(2, "山田 一郎", "子供１", "2015/06/10", 8)
+        Dim f = OpenForm1()
+        'お子様への援助（本人万が一と配偶者就労不能）
+        SelectTab(f, f.maineme_child_lifeeve_tab)
+        TypeCell(f.maineme_child_mar_datalist, "hope_aid_val", f.maineme_child_mar_datalist.NewRowIndex, "500000")
+        SelectTab(f, f.subinc_child_lifeeve_tab)
+        TypeCell(f.subinc_child_mar_datalist, "hope_aid_val", f.subinc_child_mar_datalist.NewRowIndex, "400000")
+        Assert.Equal(500000, CInt(Scalar("SELECT hope_aid_val FROM eme_chi_mar_tbl WHERE family_no = 1 AND fami_pat_no = 1 AND emergency_pat_no = 1")))
+        Assert.Equal(400000, CInt(Scalar("SELECT hope_aid_val FROM eme_chi_mar_tbl WHERE family_no = 1 AND fami_pat_no = 1 AND emergency_pat_no = 4")))
+
+        '死亡時整理資金（配偶者万が一）
+        SelectTab(f, f.subeme_future_lifeeve_tab)
+        Type(f.subeme_arrd_found, "3000000", f.subeme_arrd_found_combo)
+        Assert.Equal(3000000, CInt(Scalar("SELECT death_arr_fund_val FROM arrd_found_tbl WHERE family_no = 1 AND fami_pat_no = 1 AND emergency_pat_no = 2")))
+
+        '介護にまつわる費用１（本人就労不能）：本人（43歳）が65歳になる年の前は65歳未満の額、100歳になる年までは65歳以上の額
+        SelectTab(f, f.maininc_future_lifeeve_tab)
+        Type(f.maininc_arrd_found_c1_bef, "100000", f.maininc_arrd_found_c1_aft)
+        Type(f.maininc_arrd_found_c1_aft, "200000", f.maininc_arrd_found_c2)
+        Dim care As Integer = (2046 - 2024) * 100000 + (2081 - 2046 + 1) * 200000
+        Assert.Equal(care.ToString(), f.maininc_arrd_found_c1_all.Text)
+        Assert.Equal(100000, CInt(Scalar("SELECT care_u65_val FROM arrd_found_tbl WHERE family_no = 1 AND fami_pat_no = 1 AND emergency_pat_no = 3")))
+        Assert.Equal(care, CInt(Scalar("SELECT care_val1 FROM arrd_found_tbl WHERE family_no = 1 AND fami_pat_no = 1 AND emergency_pat_no = 3")))
+        Assert.Equal(0, CInt(Scalar("SELECT care_val1 FROM arrd_found_tbl WHERE family_no = 1 AND fami_pat_no = 1 AND emergency_pat_no = 4")))
+    End Sub
+
+    <Fact>
+    Public Sub J26_scenario_school_choices_and_education_cost_are_stored()
+        AddChild(2, "山田 一郎", "子供１", "2015/06/10", 8)
+        Dim f = OpenForm1()
+        EnterAge(f, 1, "8")
+        '学校の選択は四つのシナリオそれぞれに
+        Dim tabs = New Object() {
+            New Object() {1, f.maineme_child_lifeeve_tab, f.maineme_chi_edu1, f.maineme_chi_edu_ele_school_mno1, f.maineme_chi_edu_mid_school_mno1},
+            New Object() {2, f.subeme_child_lifeeve_tab, f.subeme_chi_edu1, f.subeme_chi_edu_ele_school_mno1, f.subeme_chi_edu_mid_school_mno1},
+            New Object() {3, f.maininc_child_lifeeve_tab, f.maininc_chi_edu1, f.maininc_chi_edu_ele_school_mno1, f.maininc_chi_edu_mid_school_mno1},
+            New Object() {4, f.subinc_child_lifeeve_tab, f.subinc_chi_edu1, f.subinc_chi_edu_ele_school_mno1, f.subinc_chi_edu_mid_school_mno1}}
+        For Each t As Object() In tabs
+            SelectTab(f, t(1))
+            Assert.True(DirectCast(t(2), Control).Visible)
+            If CInt(t(0)) = 3 Then Choose(t(3), "私立", t(4))
+        Next
+        Assert.Equal("私立", Scalar("SELECT ele_school_mno FROM eme_chi_edu_tbl WHERE emergency_pat_no = 3 AND child_edu_no = 1"))
+        Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM eme_chi_edu_tbl WHERE emergency_pat_no <> 3 AND ele_school_mno = '私立'")))
+
+        '教育費（本人就労不能）：小学校2年、残り5年に割る
+        SelectTab(f, f.maininc_child_lifeeve_tab)
+        Type(f.maininc_chi_edu_ele_school_val1, "1200000", f.maininc_chi_edu_mid_school_val1)
+        Dim where As String = " FROM eme_chi_edu_tbl WHERE family_no = 1 AND fami_pat_no = 1 AND emergency_pat_no = 3 AND child_edu_no = 1"
+        Assert.Equal(0, CInt(Scalar("SELECT ele1_val" & where)))
+        Assert.Equal(240000, CInt(Scalar("SELECT ele2_val" & where)))
+        Assert.Equal(1200000, CInt(Scalar("SELECT all_val" & where)))
+        Assert.Equal(1200000, CInt(Scalar("SELECT upall_val" & where)))
+        Assert.Equal("1200000", f.maininc_chi_edu_all_upval_label1.Text)
+        Assert.Equal(1200000, CInt(Scalar("SELECT education_all FROM emergency_pat_tbl WHERE family_no = 1 AND fami_pat_no = 1 AND emergency_pat_no = 3")))
+        Assert.Equal(0, CInt(Scalar("SELECT education_all FROM emergency_pat_tbl WHERE family_no = 1 AND fami_pat_no = 1 AND emergency_pat_no = 1")))
+    End Sub
+
+End Class
