@@ -5,6 +5,7 @@ Partial Public Class Form4
 
     Private Sub Form4_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         obj = New Common
+        Adjust(Me)
         '家族番号・パターン番号・本人/配偶者の年金計算データを読込
         Me.Pension_cal_tblTableAdapter.Fill(Me.MoneyDataSet.pension_cal_tbl, CInt(family_no_text.Text), CInt(fami_pat_no_text.Text), fs_type_text.Text)
     End Sub

@@ -4,6 +4,8 @@
 '''   行を表示しない。空になった一覧に最初の行が入るまでは追加用の行を隠す。
 ''' ・ContainerControl.Validate は何もしないので、.NET と同じく、フォーカスを離れる入力欄の値をデータに書き込む
 '''   Validate を用意する（フォームの Validate から呼ぶ）。
+''' ・入力欄の値をデータに書いても、同じ列に結び付いたほかの入力欄は古い値のままなので、.NET と同じく書いた値を映す。
+''' ・ShowDialog が使えなくしたほかのフォームは FormClosed でしか戻らないので、.NET と同じく Dispose で閉じた時も戻す。
 ''' </summary>
 Module MonoForms
 
@@ -12,6 +14,7 @@ Module MonoForms
 
     Public Sub Adjust(ByVal form As Form, Optional ByVal parent As Control = Nothing)
         If parent Is Nothing Then AddHandler form.Disposed, Sub(sender As Object, e As EventArgs) entered.Remove(form)
+        If parent Is Nothing Then AddHandler form.Disposed, Sub(sender As Object, e As EventArgs) EnableDisabledBy(form)
         For Each c As Control In If(parent, form).Controls
             Dim grid As DataGridView = TryCast(c, DataGridView)
             Dim bs As BindingSource = If(grid Is Nothing, Nothing, TryCast(grid.DataSource, BindingSource))
@@ -37,9 +40,30 @@ Module MonoForms
             If c.DataBindings.Count > 0 Then
                 Dim input As Control = c
                 AddHandler c.Enter, Sub(sender As Object, e As EventArgs) entered(form) = input
+                AddHandler c.Validated, Sub(sender As Object, e As EventArgs) ShowWritten(input)
             End If
             Adjust(form, c)
         Next
+    End Sub
+
+    '入力欄がデータに書いた値を、同じ列に結び付いたほかの入力欄に映す
+    Private Sub ShowWritten(ByVal input As Control)
+        For Each b As Binding In input.DataBindings
+            If b.BindingManagerBase Is Nothing Then Continue For
+            For Each other As Binding In b.BindingManagerBase.Bindings
+                If other IsNot b AndAlso other.BindingMemberInfo.BindingField = b.BindingMemberInfo.BindingField Then other.ReadValue()
+            Next
+        Next
+    End Sub
+
+    'Mono の ShowDialog が使えなくしたフォーム（Form.disabled_by_showdialog）を使えるように戻す
+    Private Sub EnableDisabledBy(ByVal form As Form)
+        Dim disabled As IList = TryCast(GetType(Form).GetField("disabled_by_showdialog", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)?.GetValue(form), IList)
+        If disabled Is Nothing Then Exit Sub
+        For Each f As Form In disabled
+            f.Enabled = True
+        Next
+        disabled.Clear()
     End Sub
 
     'フォーカスを離れる（最後にフォーカスを受けた）入力欄の値を、結び付いたデータに書き込む
