@@ -8,6 +8,7 @@ Partial Public Class Form8
     ''' reference fill fails.
     ''' </summary>
     Private Sub Form8_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+        Adjust(Me)
         obj = New Common
         cals = New cals
         Call obj.FormCk(child_edu_panel)

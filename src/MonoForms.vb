@@ -5,6 +5,8 @@
 ''' ・ContainerControl.Validate は何もしないので、.NET と同じく、フォーカスを離れる入力欄の値をデータに書き込む
 '''   Validate を用意する（フォームの Validate から呼ぶ）。
 ''' ・ShowDialog で開いた画面を Visible = False で隠しても ShowDialog が終わらず、呼び出し元が使えないままになる。
+''' ・入力欄の値をデータに書いても、同じ列に結び付いたほかの入力欄は古い値のままなので、.NET と同じく書いた値を映す。
+''' ・ShowDialog が使えなくしたほかのフォームは FormClosed でしか戻らないので、.NET と同じく Dispose で閉じた時も戻す。
 ''' </summary>
 Module MonoForms
 
@@ -14,6 +16,7 @@ Module MonoForms
     Public Sub Adjust(ByVal form As Form, Optional ByVal parent As Control = Nothing)
         If parent Is Nothing Then
             AddHandler form.Disposed, Sub(sender As Object, e As EventArgs) entered.Remove(form)
+            AddHandler form.Disposed, Sub(sender As Object, e As EventArgs) EnableDisabledBy(form)
             'Visible = False で隠したモーダルの画面は、.NET と同じく ShowDialog を終える
             AddHandler form.VisibleChanged,
                 Sub(sender As Object, e As EventArgs)
@@ -45,9 +48,30 @@ Module MonoForms
             If c.DataBindings.Count > 0 Then
                 Dim input As Control = c
                 AddHandler c.Enter, Sub(sender As Object, e As EventArgs) entered(form) = input
+                AddHandler c.Validated, Sub(sender As Object, e As EventArgs) ShowWritten(input)
             End If
             Adjust(form, c)
         Next
+    End Sub
+
+    '入力欄がデータに書いた値を、同じ列に結び付いたほかの入力欄に映す
+    Private Sub ShowWritten(ByVal input As Control)
+        For Each b As Binding In input.DataBindings
+            If b.BindingManagerBase Is Nothing Then Continue For
+            For Each other As Binding In b.BindingManagerBase.Bindings
+                If other IsNot b AndAlso other.BindingMemberInfo.BindingField = b.BindingMemberInfo.BindingField Then other.ReadValue()
+            Next
+        Next
+    End Sub
+
+    'Mono の ShowDialog が使えなくしたフォーム（Form.disabled_by_showdialog）を使えるように戻す
+    Private Sub EnableDisabledBy(ByVal form As Form)
+        Dim disabled As IList = TryCast(GetType(Form).GetField("disabled_by_showdialog", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)?.GetValue(form), IList)
+        If disabled Is Nothing Then Exit Sub
+        For Each f As Form In disabled
+            f.Enabled = True
+        Next
+        disabled.Clear()
     End Sub
 
     'フォーカスを離れる（最後にフォーカスを受けた）入力欄の値を、結び付いたデータに書き込む
