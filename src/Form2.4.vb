@@ -59,7 +59,7 @@ Partial Public Class Form2
 
     '選んだパターンの基準日・最終更新日・生涯収入・生涯支出をプラン詳細に表示する
     Private Sub pattern_sel_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pattern_sel.SelectedIndexChanged
-        Dim row As moneyDataSet.fam_pat_tblRow = TryCast(CType(FampattblBindingSource.Current, DataRowView)?.Row, moneyDataSet.fam_pat_tblRow)
+        Dim row As moneyDataSet.fam_pat_tblRow = TryCast(CType(pattern_sel.SelectedItem, DataRowView)?.Row, moneyDataSet.fam_pat_tblRow)
         If row Is Nothing Then Exit Sub
         sel_pat_text.Text = row.fami_pat_no
         base_date_panel.Text = If(row.Isbase_dateNull, "", row.base_date)

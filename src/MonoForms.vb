@@ -11,7 +11,12 @@ Module MonoForms
     Private ReadOnly entered As New Dictionary(Of Form, Control)
 
     Public Sub Adjust(ByVal form As Form, Optional ByVal parent As Control = Nothing)
-        If parent Is Nothing Then AddHandler form.Disposed, Sub(sender As Object, e As EventArgs) entered.Remove(form)
+        If parent Is Nothing Then
+            AddHandler form.Disposed, Sub(sender As Object, e As EventArgs) entered.Remove(form)
+            'ShowDialog 中に Dispose されたら、.NET と同じく開いた時に使えなくした画面を戻す（Mono は Close の時しか戻さない）
+            Dim disabled As Form() = Application.OpenForms.Cast(Of Form)().Where(Function(f) Not f.Enabled).ToArray()
+            AddHandler form.Disposed, Sub(sender As Object, e As EventArgs) If form.Modal Then Array.ForEach(disabled, Sub(f) f.Enabled = True)
+        End If
         For Each c As Control In If(parent, form).Controls
             Dim grid As DataGridView = TryCast(c, DataGridView)
             Dim bs As BindingSource = If(grid Is Nothing, Nothing, TryCast(grid.DataSource, BindingSource))
@@ -37,6 +42,13 @@ Module MonoForms
             If c.DataBindings.Count > 0 Then
                 Dim input As Control = c
                 AddHandler c.Enter, Sub(sender As Object, e As EventArgs) entered(form) = input
+                '.NET と同じく、一覧が空になったら入力欄を空にする（Mono は前の行の値を表示したままにする）
+                For Each b As Binding In c.DataBindings
+                    Dim src As BindingSource = TryCast(b.DataSource, BindingSource)
+                    If src IsNot Nothing AndAlso b.PropertyName = "Text" Then
+                        AddHandler src.ListChanged, Sub(sender As Object, e As System.ComponentModel.ListChangedEventArgs) If src.Count = 0 Then input.Text = ""
+                    End If
+                Next
             End If
             Adjust(form, c)
         Next
