@@ -14,12 +14,16 @@ Module TestDb
         Return dir
     End Function
 
-    ''' <summary>開いているメッセージボックスを閉じ、その本文を集める(テスト中の MsgBox で止まらないように)。</summary>
+    ''' <summary>開いているメッセージボックスを閉じ、その本文（Mono のメッセージボックスが持つ msgbox_text）を集める(テスト中の MsgBox で止まらないように)。</summary>
     Public ReadOnly Messages As New List(Of String)
     Private WithEvents closer As Timer
 
+    ''' <summary>閉じる代わりに、この文字のボタン（"Yes" など）を押して答える(Nothing なら閉じる)。</summary>
+    Public Answer As String
+
     Public Sub AutoCloseMessages()
         Messages.Clear()
+        Answer = Nothing
         If closer Is Nothing Then
             closer = New Timer With {.Interval = 50}
             closer.Start()
@@ -29,8 +33,9 @@ Module TestDb
     Private Sub closer_Tick(sender As Object, e As EventArgs) Handles closer.Tick
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             If f.GetType().Name.Contains("MessageBox") Then
-                Messages.Add(String.Join(" ", f.Controls.Cast(Of Control).Select(Function(c) c.Text)))
-                f.Close()
+                Messages.Add(CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)))
+                Dim button As Button = f.Controls.OfType(Of Button).FirstOrDefault(Function(b) b.Text = Answer)
+                If button IsNot Nothing Then button.PerformClick() Else f.Close()
             End If
         Next
     End Sub
