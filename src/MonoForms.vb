@@ -4,6 +4,9 @@
 '''   行を表示しない。空になった一覧に最初の行が入るまでは追加用の行を隠す。
 ''' ・ContainerControl.Validate は何もしないので、.NET と同じく、フォーカスを離れる入力欄の値をデータに書き込む
 '''   Validate を用意する（フォームの Validate から呼ぶ）。
+''' ・ShowDialog で開いた画面を Visible = False で隠しても ShowDialog が終わらず、呼び出し元が使えないままになる。
+''' ・ShowDialog で開いた画面を Dispose すると、開いた時に使えなくした画面が使えないまま残る。
+''' ・結び付いた一覧が空になっても、入力欄は前の行の値を表示したままになる。
 ''' </summary>
 Module MonoForms
 
@@ -16,6 +19,11 @@ Module MonoForms
             'ShowDialog 中に Dispose されたら、.NET と同じく開いた時に使えなくした画面を戻す（Mono は Close の時しか戻さない）
             Dim disabled As Form() = Application.OpenForms.Cast(Of Form)().Where(Function(f) Not f.Enabled).ToArray()
             AddHandler form.Disposed, Sub(sender As Object, e As EventArgs) If form.Modal Then Array.ForEach(disabled, Sub(f) f.Enabled = True)
+            'Visible = False で隠したモーダルの画面は、.NET と同じく ShowDialog を終える
+            AddHandler form.VisibleChanged,
+                Sub(sender As Object, e As EventArgs)
+                    If Not form.Visible AndAlso form.Modal AndAlso form.DialogResult = DialogResult.None Then form.DialogResult = DialogResult.Cancel
+                End Sub
         End If
         For Each c As Control In If(parent, form).Controls
             Dim grid As DataGridView = TryCast(c, DataGridView)

@@ -158,11 +158,11 @@ Public Class Form2Tests
     Public Sub J5_delete_asks_first_and_removes_the_pattern()
         Dim f As Form2 = Start()
 
-        Answer = "No"
+        Answer = DialogResult.No
         f.del_btn1.PerformClick()
         Assert.Equal(1, Count("fam_stru_tbl WHERE family_no = 1 AND fami_pat_no = 1"))
 
-        Answer = "Yes"
+        Answer = DialogResult.Yes
         f.del_btn1.PerformClick()
         Assert.Equal(0, Count("fam_stru_tbl WHERE family_no = 1 AND fami_pat_no = 1"))
         Assert.Equal(0, Count("fam_pat_tbl WHERE family_no = 1 AND fami_pat_no = 1"))

@@ -14,16 +14,15 @@ Module TestDb
         Return dir
     End Function
 
-    ''' <summary>開いているメッセージボックスを閉じ、その本文（Mono のメッセージボックスが持つ msgbox_text）を集める(テスト中の MsgBox で止まらないように)。</summary>
+    ''' <summary>開いているメッセージボックスを閉じ、その本文を集める(テスト中の MsgBox で止まらないように)。</summary>
     Public ReadOnly Messages As New List(Of String)
+    ''' <summary>はい/いいえ などの問いに答える値（既定は はい）。</summary>
+    Public Answer As DialogResult = DialogResult.Yes
     Private WithEvents closer As Timer
-
-    ''' <summary>閉じる代わりに、この文字のボタン（"Yes" など）を押して答える(Nothing なら閉じる)。</summary>
-    Public Answer As String
 
     Public Sub AutoCloseMessages()
         Messages.Clear()
-        Answer = Nothing
+        Answer = DialogResult.Yes
         If closer Is Nothing Then
             closer = New Timer With {.Interval = 50}
             closer.Start()
@@ -33,9 +32,10 @@ Module TestDb
     Private Sub closer_Tick(sender As Object, e As EventArgs) Handles closer.Tick
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             If f.GetType().Name.Contains("MessageBox") Then
-                Messages.Add(CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)))
-                Dim button As Button = f.Controls.OfType(Of Button).FirstOrDefault(Function(b) b.Text = Answer)
-                If button IsNot Nothing Then button.PerformClick() Else f.Close()
+                ' Mono のメッセージボックスは本文をコントロールではなくフィールドに持つ
+                Dim text = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                Messages.Add(If(text IsNot Nothing, CStr(text.GetValue(f)), f.Text))
+                f.DialogResult = Answer
             End If
         Next
     End Sub
