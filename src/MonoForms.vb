@@ -7,6 +7,7 @@
 ''' ・ShowDialog で開いた画面を Visible = False で隠しても ShowDialog が終わらず、呼び出し元が使えないままになる。
 ''' ・入力欄の値をデータに書いても、同じ列に結び付いたほかの入力欄は古い値のままなので、.NET と同じく書いた値を映す。
 ''' ・ShowDialog が使えなくしたほかのフォームは FormClosed でしか戻らないので、.NET と同じく Dispose で閉じた時も戻す。
+''' ・結び付いた一覧が空になっても、入力欄は前の行の値を表示したままになる。
 ''' </summary>
 Module MonoForms
 
@@ -49,6 +50,13 @@ Module MonoForms
                 Dim input As Control = c
                 AddHandler c.Enter, Sub(sender As Object, e As EventArgs) entered(form) = input
                 AddHandler c.Validated, Sub(sender As Object, e As EventArgs) ShowWritten(input)
+                '.NET と同じく、一覧が空になったら入力欄を空にする（Mono は前の行の値を表示したままにする）
+                For Each b As Binding In c.DataBindings
+                    Dim src As BindingSource = TryCast(b.DataSource, BindingSource)
+                    If src IsNot Nothing AndAlso b.PropertyName = "Text" Then
+                        AddHandler src.ListChanged, Sub(sender As Object, e As System.ComponentModel.ListChangedEventArgs) If src.Count = 0 Then input.Text = ""
+                    End If
+                Next
             End If
             Adjust(form, c)
         Next
