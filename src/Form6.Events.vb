@@ -3,6 +3,7 @@ Partial Public Class Form6
 
     '開いた家族・パターン・子供の教育費を読込
     Private Sub Form6_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Adjust(Me)
         obj = New Common
         cals = New cals
         Call obj.FormCk(child_edu_panel)
