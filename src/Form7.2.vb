@@ -5,6 +5,7 @@ Partial Public Class Form7
     ''' Fills the four rate tables with the rows for one family and plan.
     ''' </summary>
     Private Sub Form7_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+        Adjust(Me)
         obj = New Common
         obj.FormCk(Panel6)
 

@@ -1,4 +1,4 @@
-''' <summary>
+﻿''' <summary>
 ''' Mono の Windows フォームで、.NET と振る舞いが違う所を合わせる。各フォームの Load から Adjust を呼ぶ。
 ''' ・DataGridView は、一覧が空の時に行が入ると、最初の行の代わりに追加用の行を選んで新しい行を作り、読み込んだ
 '''   行を表示しない。空になった一覧に最初の行が入るまでは追加用の行を隠す。
@@ -7,8 +7,10 @@
 ''' ・ContainerControl.Validate は何もしないので、.NET と同じく、フォーカスを離れる入力欄の値をデータに書き込む
 '''   Validate を用意する（フォームの Validate から呼ぶ）。
 ''' ・ShowDialog で開いた画面を Visible = False で隠しても ShowDialog が終わらず、呼び出し元が使えないままになる。
-'''   ShowDialog の間に表示した呼び出し元は、画面を閉じた後も使えないままになる。ShowDialog の画面から Application.Exit
-'''   で終えると、呼び出し元のメッセージループが終わらない。
+''' ・ShowDialog の画面から Application.Exit で終えると、全ての画面が閉じても呼び出し元のメッセージループが終わらない。
+''' ・入力欄の値をデータに書いても、同じ列に結び付いたほかの入力欄は古い値のままなので、.NET と同じく書いた値を映す。
+''' ・ShowDialog が使えなくしたほかのフォームは FormClosed でしか戻らないので、.NET と同じく Dispose で閉じた時も戻す。
+''' ・結び付いた一覧が空になっても、入力欄は前の行の値を表示したままになる。
 ''' </summary>
 Module MonoForms
 
@@ -23,27 +25,11 @@ Module MonoForms
     Public Sub Adjust(ByVal form As Form, Optional ByVal parent As Control = Nothing)
         If parent Is Nothing Then
             AddHandler form.Disposed, Sub(sender As Object, e As EventArgs) entered.Remove(form)
+            AddHandler form.Disposed, Sub(sender As Object, e As EventArgs) EnableDisabledBy(form)
             'Visible = False で隠したモーダルの画面は、.NET と同じく ShowDialog を終える
             AddHandler form.VisibleChanged,
                 Sub(sender As Object, e As EventArgs)
                     If Not form.Visible AndAlso form.Modal AndAlso form.DialogResult = DialogResult.None Then form.DialogResult = DialogResult.Cancel
-                End Sub
-            'モーダルの画面を閉じる前に表示した呼び出し元（Form1 の「リストに戻る」の Form2）は、閉じた後も使えないままになる。
-            '.NET と同じく、閉じた後、モーダルの画面が残っていなければ、表示している画面を使えるようにする
-            AddHandler form.Disposed,
-                Sub(sender As Object, e As EventArgs)
-                    If Not form.Modal Then Exit Sub
-                    Dim later As New System.Windows.Forms.Timer With {.Interval = 1}
-                    AddHandler later.Tick,
-                        Sub(s As Object, t As EventArgs)
-                            later.Dispose()
-                            Dim open As List(Of Form) = Application.OpenForms.Cast(Of Form).ToList()
-                            If open.Any(Function(f) f.Modal AndAlso f.Visible) Then Exit Sub
-                            For Each f As Form In open.Where(Function(o) o.Visible AndAlso Not o.Enabled)
-                                f.Enabled = True
-                            Next
-                        End Sub
-                    later.Start()
                 End Sub
             'モーダルの画面から Application.Exit で終えると、全ての画面が閉じても呼び出し元のメッセージループが終わらず
             '（閉じた画面に終了を知らせる）、プログラムが残る。.NET と同じく、画面が全て閉じたら終える
@@ -117,6 +103,8 @@ Module MonoForms
                                     Dim y As Integer = If(cell Is Nothing OrElse cell.RowIndex = grid.NewRowIndex, -1, cell.RowIndex)
                                     '空のまま確定した行は読み直すと消えるので、その分上に戻す
                                     If y > 0 Then y -= grid.Rows.Cast(Of DataGridViewRow).Take(y).Count(Function(r) TypeOf r.DataBoundItem Is DataRowView AndAlso blank.Contains(CType(r.DataBoundItem, DataRowView).Row))
+                                    '空の行にフォームが書いた値（.NET では入った行に書く値。住宅の「現在のまま」など）も保存しない
+                                    For Each r As DataRow In blank.Where(Function(b) b.RowState = DataRowState.Modified).ToList() : r.AcceptChanges() : Next
                                     blank.Clear()
                                     Dim add As Boolean = grid.AllowUserToAddRows
                                     grid.AllowUserToAddRows = False
@@ -132,9 +120,37 @@ Module MonoForms
             If c.DataBindings.Count > 0 Then
                 Dim input As Control = c
                 AddHandler c.Enter, Sub(sender As Object, e As EventArgs) entered(form) = input
+                AddHandler c.Validated, Sub(sender As Object, e As EventArgs) ShowWritten(input)
+                '.NET と同じく、一覧が空になったら入力欄を空にする（Mono は前の行の値を表示したままにする）
+                For Each b As Binding In c.DataBindings
+                    Dim src As BindingSource = TryCast(b.DataSource, BindingSource)
+                    If src IsNot Nothing AndAlso b.PropertyName = "Text" Then
+                        AddHandler src.ListChanged, Sub(sender As Object, e As System.ComponentModel.ListChangedEventArgs) If src.Count = 0 Then input.Text = ""
+                    End If
+                Next
             End If
             Adjust(form, c)
         Next
+    End Sub
+
+    '入力欄がデータに書いた値を、同じ列に結び付いたほかの入力欄に映す
+    Private Sub ShowWritten(ByVal input As Control)
+        For Each b As Binding In input.DataBindings
+            If b.BindingManagerBase Is Nothing Then Continue For
+            For Each other As Binding In b.BindingManagerBase.Bindings
+                If other IsNot b AndAlso other.BindingMemberInfo.BindingField = b.BindingMemberInfo.BindingField Then other.ReadValue()
+            Next
+        Next
+    End Sub
+
+    'Mono の ShowDialog が使えなくしたフォーム（Form.disabled_by_showdialog）を使えるように戻す
+    Private Sub EnableDisabledBy(ByVal form As Form)
+        Dim disabled As IList = TryCast(GetType(Form).GetField("disabled_by_showdialog", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)?.GetValue(form), IList)
+        If disabled Is Nothing Then Exit Sub
+        For Each f As Form In disabled
+            f.Enabled = True
+        Next
+        disabled.Clear()
     End Sub
 
     'フォーカスを離れる（最後にフォーカスを受けた）入力欄の値を、結び付いたデータに書き込む
