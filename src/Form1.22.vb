@@ -164,6 +164,7 @@ dgv.Columns(e.ColumnIndex).Name = "emelifeins_spoincapselmno_colum" Then
         ' being edited.
         e.Row.Cells("emelifeins_family_no_colum").Value = plan_sel_family_no.Text
         e.Row.Cells("emelifeins_fami_pat_no_colum").Value = sel_fami_pat_no.Text
+        e.Row.Cells("EmelifeinsnoDataGridViewTextBoxColumn").Value = e.Row.Index + 1
     End Sub
 
     Private Sub eme_life_ins_datalist_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles eme_life_ins_datalist.CellEnter

@@ -24,6 +24,7 @@ Partial Public Class Form1
     Private Sub eme_damage_ins_datalist_DefaultValuesNeeded(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles eme_damage_ins_datalist.DefaultValuesNeeded
         e.Row.Cells("emedamageins_family_no_colum").Value = plan_sel_family_no.Text
         e.Row.Cells("emedamageins_fami_pat_no_colum").Value = sel_fami_pat_no.Text
+        e.Row.Cells("EmedamageinsnoDataGridViewTextBoxColumn").Value = e.Row.Index + 1
     End Sub
 
     Private Sub eme_damage_ins_datalist_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles eme_damage_ins_datalist.CellEnter

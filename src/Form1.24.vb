@@ -520,6 +520,7 @@ Partial Public Class Form1
         e.Row.Cells("mainemehouse_family_no_colum").Value = Me.plan_sel_family_no.Text
         e.Row.Cells("mainemehouse_fami_pat_no_colum").Value = Me.sel_fami_pat_no.Text
         e.Row.Cells("mainemehouse_emergency_pat_no_colum").Value = 1
+        e.Row.Cells("HousenoDataGridViewTextBoxColumn1").Value = e.Row.Index + 1
     End Sub
 
 

@@ -183,6 +183,7 @@ Partial Public Class Form1
             .Cells("mainemedurablegoods_family_no_colum").Value = plan_sel_family_no.Text
             .Cells("mainemedurablegoods_fami_pat_no_colum").Value = sel_fami_pat_no.Text
             .Cells("mainemedurablegoods_emergency_pat_no_colum").Value = 1
+            .Cells("DurablegoodsnoDataGridViewTextBoxColumn1").Value = .Index + 1
 
         End With
     End Sub

@@ -103,6 +103,7 @@ Partial Public Class Form1
         e.Row.Cells("mainemeleisure_family_no_colum").Value = plan_sel_family_no.Text
         e.Row.Cells("mainemeleisure_fami_pat_no_colum").Value = sel_fami_pat_no.Text
         e.Row.Cells("mainemeleisure_emergency_pat_no_colum").Value = 1
+        e.Row.Cells("LeisurenoDataGridViewTextBoxColumn1").Value = e.Row.Index + 1
     End Sub
 
     Private Sub maineme_leisure_datalist_CellEnter(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles maineme_leisure_datalist.CellEnter

@@ -628,6 +628,7 @@ Partial Public Class Form1
         e.Row.Cells("subemehouse_family_no_colum").Value = plan_sel_family_no.Text
         e.Row.Cells("subemehouse_fami_pat_no_colum").Value = sel_fami_pat_no.Text
         e.Row.Cells("subemehouse_emergency_pat_no_colum").Value = 2
+        e.Row.Cells("HousenoDataGridViewTextBoxColumn2").Value = e.Row.Index + 1
     End Sub
 
 End Class

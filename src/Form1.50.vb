@@ -258,6 +258,7 @@ Partial Public Class Form1
         e.Row.Cells("subemedurablegoods_family_no_colum").Value() = plan_sel_family_no.Text
         e.Row.Cells("subemedurablegoods_fami_pat_no_colum").Value() = sel_fami_pat_no.Text
         e.Row.Cells("subemedurablegoods_emergency_pat_no_colum").Value() = 2
+        e.Row.Cells("DurablegoodsnoDataGridViewTextBoxColumn2").Value() = e.Row.Index + 1
     End Sub
 
     Private Sub subeme_durable_goods_datalist_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles subeme_durable_goods_datalist.CellEnter

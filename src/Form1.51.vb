@@ -141,6 +141,7 @@ Partial Public Class Form1
         ' New rows take the selected family and pattern, with emergency pattern number 2, so that
         ' they belong to the current plan's queries.
         e.Row.Cells("subemeleisure_emergency_pat_no_colum").Value = 2
+        e.Row.Cells("LeisurenoDataGridViewTextBoxColumn2").Value = e.Row.Index + 1
     End Sub
 
 

@@ -750,6 +750,7 @@ Partial Public Class Form1
         e.Row.Cells("maininchouse_family_no_colum").Value = plan_sel_family_no.Text
         e.Row.Cells("maininchouse_fami_pat_no_colum").Value = sel_fami_pat_no.Text
         e.Row.Cells("maininchouse_emergency_pat_no_colum").Value = 3
+        e.Row.Cells("HousenoDataGridViewTextBoxColumn3").Value = e.Row.Index + 1
 
     End Sub
 

@@ -291,6 +291,7 @@ Partial Public Class Form1
         e.Row.Cells("mainincdurablegoods_fami_pat_no_colum").Value = sel_fami_pat_no.Text
         ' Every row added through this grid gets 3 here.
         e.Row.Cells("mainincdurablegoods_emergency_pat_no_colum").Value = 3
+        e.Row.Cells("DurablegoodsnoDataGridViewTextBoxColumn3").Value = e.Row.Index + 1
 
     End Sub
 

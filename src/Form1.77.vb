@@ -145,6 +145,7 @@ Partial Public Class Form1
         e.Row.Cells("mainincleisure_family_no_colum").Value = Me.plan_sel_family_no.Text
         e.Row.Cells("mainincleisure_fami_pat_no_colum").Value = Me.sel_fami_pat_no.Text
         e.Row.Cells("mainincleisure_emergency_pat_no_colum").Value = 3
+        e.Row.Cells("LeisurenoDataGridViewTextBoxColumn3").Value = e.Row.Index + 1
 
     End Sub
 

@@ -316,9 +316,31 @@ Partial Public Class Form1
         Me.LifeinstblBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
         Me.Life_ins_tblTableAdapter.Fill(Me.MoneyDataSet.life_ins_tbl, CInt(plan_sel_family_no.Text), CInt(sel_fami_pat_no.Text))
-        cals.plan_sel_family_no = plan_sel_family_no
-        cals.sel_fami_pat_no = sel_fami_pat_no
-        cals.ins_cals(Me)
+        Dim dgv As DataGridView = DirectCast(sender, DataGridView)
+        Dim year As Double   '基準年からの納付額
+        Dim all_pat_m As Double '基準年の納付額
+        If dgv.Columns(e.ColumnIndex).Name = "life_ins_annual_premium_colum" Or dgv.Columns(e.ColumnIndex).Name = "life_ins_pay_period_colum" Or dgv.Columns(e.ColumnIndex).Name = "life_ins_cont_year_colum" Then
+            Dim base_year() As String = Split(Fam_pat_tblTableAdapter.GetDataBy1(CInt(plan_sel_family_no.Text), CInt(sel_fami_pat_no.Text))(0).base_date, "/")
+            Dim ins_dt As MoneyDataSet.life_ins_tblDataTable = Me.MoneyDataSet.life_ins_tbl
+            For i As Integer = 0 To ins_dt.Rows.Count - 1
+                If ins_dt(i).Iscont_yearNull = False And ins_dt(i).Ispayment_periodNull = False And ins_dt(i).Isannual_premiumNull = False Then
+                    For yy As Double = ins_dt(i).cont_year To ins_dt(i).cont_year + ins_dt(i).payment_period - 1
+                        If yy >= CDbl(base_year(0)) Then
+                            year += Convert.ToDouble(ins_dt(i).annual_premium)
+                            If yy = CDbl(base_year(0)) Then
+                                all_pat_m += Convert.ToDouble(ins_dt(i).annual_premium)
+                            End If
+                        End If
+                    Next
+                End If
+            Next
+            life_ins_allyear.Text = Math.Round(year, 0, MidpointRounding.AwayFromZero)
+            life_ins_yearall.Text = all_pat_m
+            Me.Fam_pat_tbl_f1TableAdapter.life_ins_all_up(Math.Round(year, 0, MidpointRounding.AwayFromZero), all_pat_m, CInt(plan_sel_family_no.Text), CInt(sel_fami_pat_no.Text))
+            cals.plan_sel_family_no = plan_sel_family_no
+            cals.sel_fami_pat_no = sel_fami_pat_no
+            cals.ins_cals(Me)
+        End If
     End Sub
 
 #End Region
@@ -403,9 +425,31 @@ Partial Public Class Form1
         Me.DamageinstblBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
         Me.Damage_ins_tblTableAdapter.Fill(Me.MoneyDataSet.damage_ins_tbl, CInt(plan_sel_family_no.Text), CInt(sel_fami_pat_no.Text))
-        cals.plan_sel_family_no = plan_sel_family_no
-        cals.sel_fami_pat_no = sel_fami_pat_no
-        cals.ins_cals(Me)
+        Dim dgv As DataGridView = DirectCast(sender, DataGridView)
+        Dim year As Double   '基準年からの納付額
+        Dim all_pat_m As Double '基準年の納付額
+        If dgv.Columns(e.ColumnIndex).Name = "damage_ins_annual_premium_colum" Or dgv.Columns(e.ColumnIndex).Name = "damage_ins_pay_period_colum" Or dgv.Columns(e.ColumnIndex).Name = "damage_ins_cont_year_colum" Then
+            Dim base_year() As String = Split(Fam_pat_tblTableAdapter.GetDataBy1(CInt(plan_sel_family_no.Text), CInt(sel_fami_pat_no.Text))(0).base_date, "/")
+            Dim ins_dt As MoneyDataSet.damage_ins_tblDataTable = Me.MoneyDataSet.damage_ins_tbl
+            For i As Integer = 0 To ins_dt.Rows.Count - 1
+                If ins_dt(i).Iscont_yearNull = False And ins_dt(i).Ispayment_periodNull = False And ins_dt(i).Isannual_premiumNull = False Then
+                    For yy As Double = ins_dt(i).cont_year To ins_dt(i).cont_year + ins_dt(i).payment_period - 1
+                        If yy >= CDbl(base_year(0)) Then
+                            year += Convert.ToDouble(ins_dt(i).annual_premium)
+                            If yy = CDbl(base_year(0)) Then
+                                all_pat_m += Convert.ToDouble(ins_dt(i).annual_premium)
+                            End If
+                        End If
+                    Next
+                End If
+            Next
+            damage_ins_allyear.Text = Math.Round(year, 0, MidpointRounding.AwayFromZero)
+            damage_ins_yearall.Text = all_pat_m
+            Me.Fam_pat_tbl_f1TableAdapter.damage_ins_up(Math.Round(year, 0, MidpointRounding.AwayFromZero), all_pat_m, CInt(plan_sel_family_no.Text), CInt(sel_fami_pat_no.Text))
+            cals.plan_sel_family_no = plan_sel_family_no
+            cals.sel_fami_pat_no = sel_fami_pat_no
+            cals.ins_cals(Me)
+        End If
     End Sub
 
 #End Region
@@ -1856,6 +1900,7 @@ Partial Public Class Form1
         e.Row.Cells("subinchouse_family_no_colum").Value = plan_sel_family_no.Text
         e.Row.Cells("subinchouse_fami_pat_no_colum").Value = sel_fami_pat_no.Text
         e.Row.Cells("subinchouse_emergency_pat_no_colum").Value = 4
+        e.Row.Cells("HousenoDataGridViewTextBoxColumn4").Value = e.Row.Index + 1
 
     End Sub
 
@@ -2466,6 +2511,7 @@ Partial Public Class Form1
         e.Row.Cells("subincdurablegoods_family_no_colum").Value = plan_sel_family_no.Text
         e.Row.Cells("subincdurablegoods_fami_pat_no_colum").Value = sel_fami_pat_no.Text
         e.Row.Cells("subincdurablegoods_emergency_pat_no_colum").Value = 4
+        e.Row.Cells("DurablegoodsnoDataGridViewTextBoxColumn4").Value = e.Row.Index + 1
 
     End Sub
 
@@ -2613,6 +2659,7 @@ Partial Public Class Form1
         e.Row.Cells("subincleisure_family_no_colum").Value = Me.plan_sel_family_no.Text
         e.Row.Cells("subincleisure_fami_pat_no_colum").Value = Me.sel_fami_pat_no.Text
         e.Row.Cells("subincleisure_emergency_pat_no_colum").Value = 4
+        e.Row.Cells("LeisurenoDataGridViewTextBoxColumn4").Value = e.Row.Index + 1
 
     End Sub
 

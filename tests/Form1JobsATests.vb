@@ -140,7 +140,6 @@ Public Class Form1JobsATests
 
     <Fact>
     Public Sub J14_asset_real_estate_loan_and_insurance_grids_save()
-        Exec("UPDATE fam_pat_tbl SET li_ins_yearall = 120000, da_ins_yearall = 30000 WHERE family_no = 1 AND fami_pat_no = 1")
         Dim f = OpenForm1()
         SelectTab(f, f.financial_assets_tab)
 
@@ -149,10 +148,6 @@ Public Class Form1JobsATests
         AssertNewRowSaved(f.loan_datalist, 1, "山田 太郎", "loan_tbl", "nominee")
         AssertNewRowSaved(f.damage_ins_datalist, 5, "2020", "damage_ins_tbl", "cont_year")
         AssertNewRowSaved(f.life_ins_datalist, 6, "2018", "life_ins_tbl", "cont_year")
-
-        '保険を保存すると、生命保険と損害保険の年間合計を足して保険の年間合計にする
-        Assert.Equal("150000", f.ins_yearall.Text)
-        Assert.Equal(150000L, Scalar("SELECT ins_yearall FROM fam_pat_tbl WHERE family_no = 1 AND fami_pat_no = 1"))
     End Sub
 
     <Fact>

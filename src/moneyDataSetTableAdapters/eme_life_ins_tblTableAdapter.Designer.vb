@@ -201,14 +201,14 @@ Namespace moneyDataSetTableAdapters
             Me._commandCollection(0).Parameters.Add("@fami_pat_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(1) = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._commandCollection(1).Connection = Me.Connection
-            Me._commandCollection(1).CommandText = "UPDATE eme_life_ins_tbl SET cont_age = @cont_age WHERE (insure_fs_no = @Original_insure_fs_no) AND ("& _ 
-                "family_no = @Original_family_no) AND (fami_pat_no = @Original_fami_pat_no) AND (id = @Original_id)"
+            Me._commandCollection(1).CommandText = "UPDATE eme_life_ins_tbl SET cont_age = @cont_age WHERE (cont_year = @Original_cont_year) AND ("& _ 
+                "family_no = @Original_family_no) AND (fami_pat_no = @Original_fami_pat_no) AND (eme_life_ins_no = @Original_eme_life_ins_no)"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(1).Parameters.Add("@cont_age", Global.System.Data.SqlDbType.Int)
-            Me._commandCollection(1).Parameters.Add("@Original_insure_fs_no", Global.System.Data.SqlDbType.NVarChar)
+            Me._commandCollection(1).Parameters.Add("@Original_cont_year", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(1).Parameters.Add("@Original_family_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(1).Parameters.Add("@Original_fami_pat_no", Global.System.Data.SqlDbType.Int)
-            Me._commandCollection(1).Parameters.Add("@Original_id", Global.System.Data.SqlDbType.Int)
+            Me._commandCollection(1).Parameters.Add("@Original_eme_life_ins_no", Global.System.Data.SqlDbType.Int)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -237,17 +237,13 @@ Namespace moneyDataSetTableAdapters
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Overridable Function life_age_up(ByVal cont_age As Integer, ByVal Original_insure_fs_no As String, ByVal Original_family_no As Integer, ByVal Original_fami_pat_no As Integer, ByVal Original_id As Integer) As Integer
+        Public Overloads Overridable Function life_age_up(ByVal cont_age As Integer, ByVal Original_cont_year As Integer, ByVal Original_family_no As Integer, ByVal Original_fami_pat_no As Integer, ByVal Original_eme_life_ins_no As Integer) As Integer
             Dim command As Global.System.Data.SqlServerCe.SqlCeCommand = Me.CommandCollection(1)
             command.Parameters(0).Value = CType(cont_age,Integer)
-            If (Original_insure_fs_no Is Nothing) Then
-                command.Parameters(1).Value = Global.System.DBNull.Value
-            Else
-                command.Parameters(1).Value = CType(Original_insure_fs_no,String)
-            End If
+            command.Parameters(1).Value = CType(Original_cont_year,Integer)
             command.Parameters(2).Value = CType(Original_family_no,Integer)
             command.Parameters(3).Value = CType(Original_fami_pat_no,Integer)
-            command.Parameters(4).Value = CType(Original_id,Integer)
+            command.Parameters(4).Value = CType(Original_eme_life_ins_no,Integer)
             Dim previousConnectionState As Global.System.Data.ConnectionState = command.Connection.State
             If ((command.Connection.State And Global.System.Data.ConnectionState.Open)  _
                         <> Global.System.Data.ConnectionState.Open) Then

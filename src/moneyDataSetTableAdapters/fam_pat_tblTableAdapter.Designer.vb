@@ -2691,7 +2691,7 @@ Namespace moneyDataSetTableAdapters
         End Sub
         
         Private Sub InitCommandCollection()
-            Me._commandCollection = New Global.System.Data.SqlServerCe.SqlCeCommand(10) {}
+            Me._commandCollection = New Global.System.Data.SqlServerCe.SqlCeCommand(12) {}
             Me._commandCollection(0) = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._commandCollection(0).Connection = Me.Connection
             Me._commandCollection(0).CommandText = "SELECT id, family_no, fami_pat_no, pat_name, pat_detail, base_date, update_date, closing_month, all_"& _ 
@@ -2798,6 +2798,24 @@ Namespace moneyDataSetTableAdapters
             Me._commandCollection(10).Parameters.Add("@ins_all", Global.System.Data.SqlDbType.Decimal)
             Me._commandCollection(10).Parameters.Add("@Original_family_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(10).Parameters.Add("@Original_fami_pat_no", Global.System.Data.SqlDbType.Int)
+            Me._commandCollection(11) = New Global.System.Data.SqlServerCe.SqlCeCommand()
+            Me._commandCollection(11).Connection = Me.Connection
+            Me._commandCollection(11).CommandText = "UPDATE fam_pat_tbl SET li_ins_yearall = @li_ins_yearall, li_ins_all = @li_ins_all WHERE (family_no ="& _ 
+                " @Original_family_no) AND (fami_pat_no = @Original_fami_pat_no)"
+            Me._commandCollection(11).CommandType = Global.System.Data.CommandType.Text
+            Me._commandCollection(11).Parameters.Add("@li_ins_yearall", Global.System.Data.SqlDbType.Decimal)
+            Me._commandCollection(11).Parameters.Add("@li_ins_all", Global.System.Data.SqlDbType.Decimal)
+            Me._commandCollection(11).Parameters.Add("@Original_family_no", Global.System.Data.SqlDbType.Int)
+            Me._commandCollection(11).Parameters.Add("@Original_fami_pat_no", Global.System.Data.SqlDbType.Int)
+            Me._commandCollection(12) = New Global.System.Data.SqlServerCe.SqlCeCommand()
+            Me._commandCollection(12).Connection = Me.Connection
+            Me._commandCollection(12).CommandText = "UPDATE fam_pat_tbl SET da_ins_yearall = @da_ins_yearall, da_ins_all = @da_ins_all WHERE (family_no ="& _ 
+                " @Original_family_no) AND (fami_pat_no = @Original_fami_pat_no)"
+            Me._commandCollection(12).CommandType = Global.System.Data.CommandType.Text
+            Me._commandCollection(12).Parameters.Add("@da_ins_yearall", Global.System.Data.SqlDbType.Decimal)
+            Me._commandCollection(12).Parameters.Add("@da_ins_all", Global.System.Data.SqlDbType.Decimal)
+            Me._commandCollection(12).Parameters.Add("@Original_family_no", Global.System.Data.SqlDbType.Int)
+            Me._commandCollection(12).Parameters.Add("@Original_fami_pat_no", Global.System.Data.SqlDbType.Int)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -3042,6 +3060,54 @@ Namespace moneyDataSetTableAdapters
             Dim command As Global.System.Data.SqlServerCe.SqlCeCommand = Me.CommandCollection(10)
             command.Parameters(0).Value = CType(ins_yearall,Decimal)
             command.Parameters(1).Value = CType(ins_all,Decimal)
+            command.Parameters(2).Value = CType(Original_family_no,Integer)
+            command.Parameters(3).Value = CType(Original_fami_pat_no,Integer)
+            Dim previousConnectionState As Global.System.Data.ConnectionState = command.Connection.State
+            If ((command.Connection.State And Global.System.Data.ConnectionState.Open)  _
+                        <> Global.System.Data.ConnectionState.Open) Then
+                command.Connection.Open
+            End If
+            Dim returnValue As Integer
+            Try 
+                returnValue = command.ExecuteNonQuery
+            Finally
+                If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
+                    command.Connection.Close
+                End If
+            End Try
+            Return returnValue
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Overloads Overridable Function life_ins_all_up(ByVal li_ins_all As Decimal, ByVal li_ins_yearall As Decimal, ByVal Original_family_no As Integer, ByVal Original_fami_pat_no As Integer) As Integer
+            Dim command As Global.System.Data.SqlServerCe.SqlCeCommand = Me.CommandCollection(11)
+            command.Parameters(0).Value = CType(li_ins_yearall,Decimal)
+            command.Parameters(1).Value = CType(li_ins_all,Decimal)
+            command.Parameters(2).Value = CType(Original_family_no,Integer)
+            command.Parameters(3).Value = CType(Original_fami_pat_no,Integer)
+            Dim previousConnectionState As Global.System.Data.ConnectionState = command.Connection.State
+            If ((command.Connection.State And Global.System.Data.ConnectionState.Open)  _
+                        <> Global.System.Data.ConnectionState.Open) Then
+                command.Connection.Open
+            End If
+            Dim returnValue As Integer
+            Try 
+                returnValue = command.ExecuteNonQuery
+            Finally
+                If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
+                    command.Connection.Close
+                End If
+            End Try
+            Return returnValue
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Overloads Overridable Function damage_ins_up(ByVal da_ins_all As Decimal, ByVal da_ins_yearall As Decimal, ByVal Original_family_no As Integer, ByVal Original_fami_pat_no As Integer) As Integer
+            Dim command As Global.System.Data.SqlServerCe.SqlCeCommand = Me.CommandCollection(12)
+            command.Parameters(0).Value = CType(da_ins_yearall,Decimal)
+            command.Parameters(1).Value = CType(da_ins_all,Decimal)
             command.Parameters(2).Value = CType(Original_family_no,Integer)
             command.Parameters(3).Value = CType(Original_fami_pat_no,Integer)
             Dim previousConnectionState As Global.System.Data.ConnectionState = command.Connection.State
