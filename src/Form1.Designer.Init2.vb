@@ -373,7 +373,7 @@ Partial Class Form1
         Me.all_income_allyear_label.Name = "all_income_allyear_label"
         Me.all_income_allyear_label.Size = New System.Drawing.Size(50, 12)
         Me.all_income_allyear_label.TabIndex = 0
-        Me.all_income_allyear_label.Text = "年間合計"
+        Me.all_income_allyear_label.Text = "合計金額"
         '
         'all_income_allyear
         '
@@ -400,7 +400,7 @@ Partial Class Form1
         Me.all_income_yearall_label.Name = "all_income_yearall_label"
         Me.all_income_yearall_label.Size = New System.Drawing.Size(50, 12)
         Me.all_income_yearall_label.TabIndex = 3
-        Me.all_income_yearall_label.Text = "合計金額"
+        Me.all_income_yearall_label.Text = "年間合計"
         '
         'all_income_yearall
         '
@@ -563,7 +563,7 @@ Partial Class Form1
         Me.oth_income_allyear_label.Name = "oth_income_allyear_label"
         Me.oth_income_allyear_label.Size = New System.Drawing.Size(50, 12)
         Me.oth_income_allyear_label.TabIndex = 0
-        Me.oth_income_allyear_label.Text = "年間合計"
+        Me.oth_income_allyear_label.Text = "合計金額"
         '
         'oth_income_allyear
         '
@@ -590,7 +590,7 @@ Partial Class Form1
         Me.oth_income_yearall_label.Name = "oth_income_yearall_label"
         Me.oth_income_yearall_label.Size = New System.Drawing.Size(50, 12)
         Me.oth_income_yearall_label.TabIndex = 3
-        Me.oth_income_yearall_label.Text = "合計金額"
+        Me.oth_income_yearall_label.Text = "年間合計"
         '
         'oth_income_yearall
         '
@@ -756,7 +756,7 @@ Partial Class Form1
         Me.re_interd_allyear_label.Name = "re_interd_allyear_label"
         Me.re_interd_allyear_label.Size = New System.Drawing.Size(50, 12)
         Me.re_interd_allyear_label.TabIndex = 0
-        Me.re_interd_allyear_label.Text = "年間合計"
+        Me.re_interd_allyear_label.Text = "合計金額"
         '
         're_interd_allyear
         '
@@ -783,7 +783,7 @@ Partial Class Form1
         Me.re_interd_yearall_label.Name = "re_interd_yearall_label"
         Me.re_interd_yearall_label.Size = New System.Drawing.Size(50, 12)
         Me.re_interd_yearall_label.TabIndex = 3
-        Me.re_interd_yearall_label.Text = "合計金額"
+        Me.re_interd_yearall_label.Text = "年間合計"
         '
         're_interd_yearall
         '
@@ -942,7 +942,7 @@ Partial Class Form1
         Me.tmp_income_allyear_label.Name = "tmp_income_allyear_label"
         Me.tmp_income_allyear_label.Size = New System.Drawing.Size(50, 12)
         Me.tmp_income_allyear_label.TabIndex = 0
-        Me.tmp_income_allyear_label.Text = "年間合計"
+        Me.tmp_income_allyear_label.Text = "合計金額"
         '
         'tmp_income_allyear
         '
@@ -969,7 +969,7 @@ Partial Class Form1
         Me.tmp_income_yearall_label.Name = "tmp_income_yearall_label"
         Me.tmp_income_yearall_label.Size = New System.Drawing.Size(50, 12)
         Me.tmp_income_yearall_label.TabIndex = 3
-        Me.tmp_income_yearall_label.Text = "合計金額"
+        Me.tmp_income_yearall_label.Text = "年間合計"
         '
         'tmp_income_yearall
         '
@@ -1132,7 +1132,7 @@ Partial Class Form1
         Me.ano_income_allyear_label.Name = "ano_income_allyear_label"
         Me.ano_income_allyear_label.Size = New System.Drawing.Size(50, 12)
         Me.ano_income_allyear_label.TabIndex = 0
-        Me.ano_income_allyear_label.Text = "年間合計"
+        Me.ano_income_allyear_label.Text = "合計金額"
         '
         'ano_income_allyear
         '
@@ -1159,7 +1159,7 @@ Partial Class Form1
         Me.ano_income_yearall_label.Name = "ano_income_yearall_label"
         Me.ano_income_yearall_label.Size = New System.Drawing.Size(50, 12)
         Me.ano_income_yearall_label.TabIndex = 3
-        Me.ano_income_yearall_label.Text = "合計金額"
+        Me.ano_income_yearall_label.Text = "年間合計"
         '
         'ano_income_yearall
         '
@@ -1315,7 +1315,7 @@ Partial Class Form1
         Me.soc_ins_allyear_label.Name = "soc_ins_allyear_label"
         Me.soc_ins_allyear_label.Size = New System.Drawing.Size(50, 12)
         Me.soc_ins_allyear_label.TabIndex = 0
-        Me.soc_ins_allyear_label.Text = "年間合計"
+        Me.soc_ins_allyear_label.Text = "合計金額"
         '
         'soc_ins_allyear
         '
@@ -1342,7 +1342,7 @@ Partial Class Form1
         Me.soc_ins_yearall_label.Name = "soc_ins_yearall_label"
         Me.soc_ins_yearall_label.Size = New System.Drawing.Size(50, 12)
         Me.soc_ins_yearall_label.TabIndex = 3
-        Me.soc_ins_yearall_label.Text = "合計金額"
+        Me.soc_ins_yearall_label.Text = "年間合計"
         '
         'soc_ins_yearall
         '
@@ -1491,7 +1491,7 @@ Partial Class Form1
         Me.tax_allyear_label.Name = "tax_allyear_label"
         Me.tax_allyear_label.Size = New System.Drawing.Size(50, 12)
         Me.tax_allyear_label.TabIndex = 0
-        Me.tax_allyear_label.Text = "年間合計"
+        Me.tax_allyear_label.Text = "合計金額"
         '
         'tax_allyear
         '
@@ -1518,7 +1518,7 @@ Partial Class Form1
         Me.tax_yearall_label.Name = "tax_yearall_label"
         Me.tax_yearall_label.Size = New System.Drawing.Size(50, 12)
         Me.tax_yearall_label.TabIndex = 3
-        Me.tax_yearall_label.Text = "合計金額"
+        Me.tax_yearall_label.Text = "年間合計"
         '
         'tax_yearall
         '
@@ -1565,7 +1565,7 @@ Partial Class Form1
         Me.income_tab_allyear_label.Name = "income_tab_allyear_label"
         Me.income_tab_allyear_label.Size = New System.Drawing.Size(50, 12)
         Me.income_tab_allyear_label.TabIndex = 0
-        Me.income_tab_allyear_label.Text = "年間合計"
+        Me.income_tab_allyear_label.Text = "合計金額"
         '
         'income_tab_allyear
         '
@@ -1592,7 +1592,7 @@ Partial Class Form1
         Me.income_tab_yearall_label.Name = "income_tab_yearall_label"
         Me.income_tab_yearall_label.Size = New System.Drawing.Size(50, 12)
         Me.income_tab_yearall_label.TabIndex = 3
-        Me.income_tab_yearall_label.Text = "合計金額"
+        Me.income_tab_yearall_label.Text = "年間合計"
         '
         'income_tab_yearall
         '

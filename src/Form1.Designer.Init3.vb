@@ -3076,7 +3076,7 @@ Partial Class Form1
         '
         Me.maineme_child_mar_datalist.AllowUserToResizeRows = False
         Me.maineme_child_mar_datalist.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.maineme_child_mar_datalist.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.mainemechildmar_fsno_colum, Me.mainemechildmar_hopeaidage_colum, Me.DataGridViewTextBoxColumn36, Me.mainemechildmar_hopeaidval_colum, Me.IdDataGridViewTextBoxColumn28, Me.mainemechildmar_family_no_colum, Me.mainemechildmar_fami_pat_no_colum, Me.ChildmarnoDataGridViewTextBoxColumn1, Me.mainemechildmar_emergency_pat_no_colum})
+        Me.maineme_child_mar_datalist.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.mainemechildmar_fsno_colum, Me.mainemechildmar_hopeaidage_colum, Me.DataGridViewTextBoxColumn36, Me.mainemechildmar_hopeaidval_colum, Me.mainemechildmar_family_no_colum, Me.mainemechildmar_fami_pat_no_colum, Me.mainemechildmar_emergency_pat_no_colum, Me.ChildmarnoDataGridViewTextBoxColumn1, Me.IdDataGridViewTextBoxColumn28})
         Me.maineme_child_mar_datalist.DataSource = Me.EmechimartblBindingSource
         Me.maineme_child_mar_datalist.Location = New System.Drawing.Point(6, 38)
         Me.maineme_child_mar_datalist.Name = "maineme_child_mar_datalist"
@@ -3115,13 +3115,6 @@ Partial Class Form1
         Me.mainemechildmar_hopeaidval_colum.Name = "mainemechildmar_hopeaidval_colum"
         Me.mainemechildmar_hopeaidval_colum.Width = 60
         '
-        'IdDataGridViewTextBoxColumn28
-        '
-        Me.IdDataGridViewTextBoxColumn28.DataPropertyName = "id"
-        Me.IdDataGridViewTextBoxColumn28.HeaderText = "id"
-        Me.IdDataGridViewTextBoxColumn28.Name = "IdDataGridViewTextBoxColumn28"
-        Me.IdDataGridViewTextBoxColumn28.Visible = False
-        '
         'mainemechildmar_family_no_colum
         '
         Me.mainemechildmar_family_no_colum.DataPropertyName = "family_no"
@@ -3136,6 +3129,13 @@ Partial Class Form1
         Me.mainemechildmar_fami_pat_no_colum.Name = "mainemechildmar_fami_pat_no_colum"
         Me.mainemechildmar_fami_pat_no_colum.Visible = False
         '
+        'mainemechildmar_emergency_pat_no_colum
+        '
+        Me.mainemechildmar_emergency_pat_no_colum.DataPropertyName = "emergency_pat_no"
+        Me.mainemechildmar_emergency_pat_no_colum.HeaderText = "emergency_pat_no"
+        Me.mainemechildmar_emergency_pat_no_colum.Name = "mainemechildmar_emergency_pat_no_colum"
+        Me.mainemechildmar_emergency_pat_no_colum.Visible = False
+        '
         'ChildmarnoDataGridViewTextBoxColumn1
         '
         Me.ChildmarnoDataGridViewTextBoxColumn1.DataPropertyName = "child_mar_no"
@@ -3143,12 +3143,12 @@ Partial Class Form1
         Me.ChildmarnoDataGridViewTextBoxColumn1.Name = "ChildmarnoDataGridViewTextBoxColumn1"
         Me.ChildmarnoDataGridViewTextBoxColumn1.Visible = False
         '
-        'mainemechildmar_emergency_pat_no_colum
+        'IdDataGridViewTextBoxColumn28
         '
-        Me.mainemechildmar_emergency_pat_no_colum.DataPropertyName = "emergency_pat_no"
-        Me.mainemechildmar_emergency_pat_no_colum.HeaderText = "emergency_pat_no"
-        Me.mainemechildmar_emergency_pat_no_colum.Name = "mainemechildmar_emergency_pat_no_colum"
-        Me.mainemechildmar_emergency_pat_no_colum.Visible = False
+        Me.IdDataGridViewTextBoxColumn28.DataPropertyName = "id"
+        Me.IdDataGridViewTextBoxColumn28.HeaderText = "id"
+        Me.IdDataGridViewTextBoxColumn28.Name = "IdDataGridViewTextBoxColumn28"
+        Me.IdDataGridViewTextBoxColumn28.Visible = False
         '
         'maineme_child_mar_all_panel
         '
@@ -3263,7 +3263,7 @@ Partial Class Form1
         '
         Me.subeme_house_datalist.AllowUserToResizeRows = False
         Me.subeme_house_datalist.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.subeme_house_datalist.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.subemehouse_rentchangemno_colum, Me.subemehouse_rent_colum, Me.subemehouse_housingcosts_colum, Me.subemehouse_mortgageremrate_colum, Me.subemehouse_realestateno_colum, Me.subemehouse_hhitemmno_colum, Me.subemehouse_scheyear_colum, Me.subemehouse_scheloc_colum, Me.subemehouse_buildtypemno1_colum, Me.subemehouse_buildtypemno2_colum, Me.subemehouse_scheval_colum, Me.subemehouse_downpayment_colum, Me.subemehouse_houserepmno_colum, Me.subemehouse_payyear_colum, Me.subemehouse_interestrate_colum, Me.subemehouse_whoaid_colum, Me.subemehouse_aidval_colum, Me.subemehouse_propertytax_colum, Me.subemehouse_parkingfees_colum, Me.subemehouse_commonexpenses_colum, Me.subemehouse_insurance_colum, Me.subemehouse_allvalue_colum, Me.subeme_house_val, Me.subeme_house_all_val, Me.IdDataGridViewTextBoxColumn22, Me.HousenoDataGridViewTextBoxColumn2, Me.subemehouse_family_no_colum, Me.subemehouse_fami_pat_no_colum, Me.subemehouse_emergency_pat_no_colum, Me.HctypemnoDataGridViewTextBoxColumn3, Me.AllexpensesDataGridViewTextBoxColumn2})
+        Me.subeme_house_datalist.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.subemehouse_rentchangemno_colum, Me.subemehouse_rent_colum, Me.subemehouse_housingcosts_colum, Me.subemehouse_mortgageremrate_colum, Me.subemehouse_realestateno_colum, Me.subemehouse_hhitemmno_colum, Me.subemehouse_scheyear_colum, Me.subemehouse_scheloc_colum, Me.subemehouse_buildtypemno1_colum, Me.subemehouse_buildtypemno2_colum, Me.subemehouse_scheval_colum, Me.subemehouse_downpayment_colum, Me.subemehouse_houserepmno_colum, Me.subemehouse_payyear_colum, Me.subemehouse_interestrate_colum, Me.subemehouse_whoaid_colum, Me.subemehouse_aidval_colum, Me.subemehouse_propertytax_colum, Me.subemehouse_parkingfees_colum, Me.subemehouse_commonexpenses_colum, Me.subemehouse_insurance_colum, Me.subemehouse_allvalue_colum, Me.subeme_house_val, Me.subeme_house_all_val, Me.subemehouse_family_no_colum, Me.subemehouse_fami_pat_no_colum, Me.subemehouse_emergency_pat_no_colum, Me.IdDataGridViewTextBoxColumn22, Me.HousenoDataGridViewTextBoxColumn2, Me.HctypemnoDataGridViewTextBoxColumn3, Me.AllexpensesDataGridViewTextBoxColumn2})
         Me.subeme_house_datalist.DataSource = Me.Emehousetbl1BindingSource
         Me.subeme_house_datalist.Location = New System.Drawing.Point(6, 48)
         Me.subeme_house_datalist.Name = "subeme_house_datalist"
@@ -3454,20 +3454,6 @@ Partial Class Form1
         Me.subeme_house_all_val.Name = "subeme_house_all_val"
         Me.subeme_house_all_val.Width = 78
         '
-        'IdDataGridViewTextBoxColumn22
-        '
-        Me.IdDataGridViewTextBoxColumn22.DataPropertyName = "id"
-        Me.IdDataGridViewTextBoxColumn22.HeaderText = "id"
-        Me.IdDataGridViewTextBoxColumn22.Name = "IdDataGridViewTextBoxColumn22"
-        Me.IdDataGridViewTextBoxColumn22.Visible = False
-        '
-        'HousenoDataGridViewTextBoxColumn2
-        '
-        Me.HousenoDataGridViewTextBoxColumn2.DataPropertyName = "house_no"
-        Me.HousenoDataGridViewTextBoxColumn2.HeaderText = "house_no"
-        Me.HousenoDataGridViewTextBoxColumn2.Name = "HousenoDataGridViewTextBoxColumn2"
-        Me.HousenoDataGridViewTextBoxColumn2.Visible = False
-        '
         'subemehouse_family_no_colum
         '
         Me.subemehouse_family_no_colum.DataPropertyName = "family_no"
@@ -3488,6 +3474,20 @@ Partial Class Form1
         Me.subemehouse_emergency_pat_no_colum.HeaderText = "emergency_pat_no"
         Me.subemehouse_emergency_pat_no_colum.Name = "subemehouse_emergency_pat_no_colum"
         Me.subemehouse_emergency_pat_no_colum.Visible = False
+        '
+        'IdDataGridViewTextBoxColumn22
+        '
+        Me.IdDataGridViewTextBoxColumn22.DataPropertyName = "id"
+        Me.IdDataGridViewTextBoxColumn22.HeaderText = "id"
+        Me.IdDataGridViewTextBoxColumn22.Name = "IdDataGridViewTextBoxColumn22"
+        Me.IdDataGridViewTextBoxColumn22.Visible = False
+        '
+        'HousenoDataGridViewTextBoxColumn2
+        '
+        Me.HousenoDataGridViewTextBoxColumn2.DataPropertyName = "house_no"
+        Me.HousenoDataGridViewTextBoxColumn2.HeaderText = "house_no"
+        Me.HousenoDataGridViewTextBoxColumn2.Name = "HousenoDataGridViewTextBoxColumn2"
+        Me.HousenoDataGridViewTextBoxColumn2.Visible = False
         '
         'HctypemnoDataGridViewTextBoxColumn3
         '
@@ -8175,7 +8175,7 @@ Partial Class Form1
         '
         Me.subeme_child_mar_datalist.AllowUserToResizeRows = False
         Me.subeme_child_mar_datalist.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.subeme_child_mar_datalist.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.subemechildmar_fsno_colum, Me.subemechildmar_hopeaidage_colum, Me.DataGridViewTextBoxColumn37, Me.subemechildmar_hopeaidval_colum, Me.IdDataGridViewTextBoxColumn33, Me.subemechildmar_family_no_colum, Me.subemechildmar_fami_pat_no_colum, Me.child_mar_no, Me.subemechildmar_emergency_pat_no_colum})
+        Me.subeme_child_mar_datalist.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.subemechildmar_fsno_colum, Me.subemechildmar_hopeaidage_colum, Me.DataGridViewTextBoxColumn37, Me.subemechildmar_hopeaidval_colum, Me.subemechildmar_family_no_colum, Me.subemechildmar_fami_pat_no_colum, Me.subemechildmar_emergency_pat_no_colum, Me.child_mar_no, Me.IdDataGridViewTextBoxColumn33})
         Me.subeme_child_mar_datalist.DataSource = Me.Emechimartbl1BindingSource
         Me.subeme_child_mar_datalist.Location = New System.Drawing.Point(6, 38)
         Me.subeme_child_mar_datalist.Name = "subeme_child_mar_datalist"
@@ -8214,13 +8214,6 @@ Partial Class Form1
         Me.subemechildmar_hopeaidval_colum.Name = "subemechildmar_hopeaidval_colum"
         Me.subemechildmar_hopeaidval_colum.Width = 60
         '
-        'IdDataGridViewTextBoxColumn33
-        '
-        Me.IdDataGridViewTextBoxColumn33.DataPropertyName = "id"
-        Me.IdDataGridViewTextBoxColumn33.HeaderText = "id"
-        Me.IdDataGridViewTextBoxColumn33.Name = "IdDataGridViewTextBoxColumn33"
-        Me.IdDataGridViewTextBoxColumn33.Visible = False
-        '
         'subemechildmar_family_no_colum
         '
         Me.subemechildmar_family_no_colum.DataPropertyName = "family_no"
@@ -8235,6 +8228,13 @@ Partial Class Form1
         Me.subemechildmar_fami_pat_no_colum.Name = "subemechildmar_fami_pat_no_colum"
         Me.subemechildmar_fami_pat_no_colum.Visible = False
         '
+        'subemechildmar_emergency_pat_no_colum
+        '
+        Me.subemechildmar_emergency_pat_no_colum.DataPropertyName = "emergency_pat_no"
+        Me.subemechildmar_emergency_pat_no_colum.HeaderText = "emergency_pat_no"
+        Me.subemechildmar_emergency_pat_no_colum.Name = "subemechildmar_emergency_pat_no_colum"
+        Me.subemechildmar_emergency_pat_no_colum.Visible = False
+        '
         'child_mar_no
         '
         Me.child_mar_no.DataPropertyName = "child_mar_no"
@@ -8242,12 +8242,12 @@ Partial Class Form1
         Me.child_mar_no.Name = "child_mar_no"
         Me.child_mar_no.Visible = False
         '
-        'subemechildmar_emergency_pat_no_colum
+        'IdDataGridViewTextBoxColumn33
         '
-        Me.subemechildmar_emergency_pat_no_colum.DataPropertyName = "emergency_pat_no"
-        Me.subemechildmar_emergency_pat_no_colum.HeaderText = "emergency_pat_no"
-        Me.subemechildmar_emergency_pat_no_colum.Name = "subemechildmar_emergency_pat_no_colum"
-        Me.subemechildmar_emergency_pat_no_colum.Visible = False
+        Me.IdDataGridViewTextBoxColumn33.DataPropertyName = "id"
+        Me.IdDataGridViewTextBoxColumn33.HeaderText = "id"
+        Me.IdDataGridViewTextBoxColumn33.Name = "IdDataGridViewTextBoxColumn33"
+        Me.IdDataGridViewTextBoxColumn33.Visible = False
         '
         'subeme_child_mar_all_panel
         '
@@ -8365,7 +8365,7 @@ Partial Class Form1
         '
         Me.maininc_house_datalist.AllowUserToResizeRows = False
         Me.maininc_house_datalist.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.maininc_house_datalist.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.maininchouse_rentchangemno_colum, Me.maininchouse_rent_colum, Me.maininchouse_housingcosts_colum, Me.maininchouse_mortgageremrate_colum, Me.maininchouse_realestateno_colum, Me.maininchouse_hhitemmno_colum, Me.maininchouse_scheyear_colum, Me.maininchouse_scheloc_colum, Me.maininchouse_buildtypemno1_colum, Me.maininchouse_buildtypemno2_colum, Me.maininchouse_scheval_colum, Me.maininchouse_downpayment_colum, Me.maininchouse_houserepmno_colum, Me.maininchouse_payyear_colum, Me.maininchouse_interestrate_colum, Me.maininchouse_whoaid_colum, Me.maininchouse_aidval_colum, Me.maininchouse_propertytax_colum, Me.maininchouse_parkingfees_colum, Me.maininchouse_commonexpenses_colum, Me.maininchouse_insurance_colum, Me.maininchouse_allvalue_colum, Me.house_val, Me.house_all_val, Me.IdDataGridViewTextBoxColumn27, Me.HousenoDataGridViewTextBoxColumn3, Me.maininchouse_family_no_colum, Me.maininchouse_fami_pat_no_colum, Me.maininchouse_emergency_pat_no_colum, Me.HctypemnoDataGridViewTextBoxColumn2, Me.AllexpensesDataGridViewTextBoxColumn1})
+        Me.maininc_house_datalist.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.maininchouse_rentchangemno_colum, Me.maininchouse_rent_colum, Me.maininchouse_housingcosts_colum, Me.maininchouse_mortgageremrate_colum, Me.maininchouse_realestateno_colum, Me.maininchouse_hhitemmno_colum, Me.maininchouse_scheyear_colum, Me.maininchouse_scheloc_colum, Me.maininchouse_buildtypemno1_colum, Me.maininchouse_buildtypemno2_colum, Me.maininchouse_scheval_colum, Me.maininchouse_downpayment_colum, Me.maininchouse_houserepmno_colum, Me.maininchouse_payyear_colum, Me.maininchouse_interestrate_colum, Me.maininchouse_whoaid_colum, Me.maininchouse_aidval_colum, Me.maininchouse_propertytax_colum, Me.maininchouse_parkingfees_colum, Me.maininchouse_commonexpenses_colum, Me.maininchouse_insurance_colum, Me.maininchouse_allvalue_colum, Me.house_val, Me.house_all_val, Me.maininchouse_family_no_colum, Me.maininchouse_fami_pat_no_colum, Me.maininchouse_emergency_pat_no_colum, Me.IdDataGridViewTextBoxColumn27, Me.HousenoDataGridViewTextBoxColumn3, Me.HctypemnoDataGridViewTextBoxColumn2, Me.AllexpensesDataGridViewTextBoxColumn1})
         Me.maininc_house_datalist.DataSource = Me.Emehousetbl2BindingSource
         Me.maininc_house_datalist.Location = New System.Drawing.Point(6, 48)
         Me.maininc_house_datalist.Name = "maininc_house_datalist"
@@ -8556,20 +8556,6 @@ Partial Class Form1
         Me.house_all_val.Name = "house_all_val"
         Me.house_all_val.Width = 78
         '
-        'IdDataGridViewTextBoxColumn27
-        '
-        Me.IdDataGridViewTextBoxColumn27.DataPropertyName = "id"
-        Me.IdDataGridViewTextBoxColumn27.HeaderText = "id"
-        Me.IdDataGridViewTextBoxColumn27.Name = "IdDataGridViewTextBoxColumn27"
-        Me.IdDataGridViewTextBoxColumn27.Visible = False
-        '
-        'HousenoDataGridViewTextBoxColumn3
-        '
-        Me.HousenoDataGridViewTextBoxColumn3.DataPropertyName = "house_no"
-        Me.HousenoDataGridViewTextBoxColumn3.HeaderText = "house_no"
-        Me.HousenoDataGridViewTextBoxColumn3.Name = "HousenoDataGridViewTextBoxColumn3"
-        Me.HousenoDataGridViewTextBoxColumn3.Visible = False
-        '
         'maininchouse_family_no_colum
         '
         Me.maininchouse_family_no_colum.DataPropertyName = "family_no"
@@ -8590,6 +8576,20 @@ Partial Class Form1
         Me.maininchouse_emergency_pat_no_colum.HeaderText = "emergency_pat_no"
         Me.maininchouse_emergency_pat_no_colum.Name = "maininchouse_emergency_pat_no_colum"
         Me.maininchouse_emergency_pat_no_colum.Visible = False
+        '
+        'IdDataGridViewTextBoxColumn27
+        '
+        Me.IdDataGridViewTextBoxColumn27.DataPropertyName = "id"
+        Me.IdDataGridViewTextBoxColumn27.HeaderText = "id"
+        Me.IdDataGridViewTextBoxColumn27.Name = "IdDataGridViewTextBoxColumn27"
+        Me.IdDataGridViewTextBoxColumn27.Visible = False
+        '
+        'HousenoDataGridViewTextBoxColumn3
+        '
+        Me.HousenoDataGridViewTextBoxColumn3.DataPropertyName = "house_no"
+        Me.HousenoDataGridViewTextBoxColumn3.HeaderText = "house_no"
+        Me.HousenoDataGridViewTextBoxColumn3.Name = "HousenoDataGridViewTextBoxColumn3"
+        Me.HousenoDataGridViewTextBoxColumn3.Visible = False
         '
         'HctypemnoDataGridViewTextBoxColumn2
         '

@@ -4160,7 +4160,7 @@ Partial Class Form1
         '
         Me.maininc_child_mar_datalist.AllowUserToResizeRows = False
         Me.maininc_child_mar_datalist.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.maininc_child_mar_datalist.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.mainincchildmar_fsno_colum, Me.mainincchildmar_hopeaidage_colum, Me.DataGridViewTextBoxColumn46, Me.mainincchildmar_hopeaidval_colum, Me.IdDataGridViewTextBoxColumn38, Me.mainincchildmar_family_no_colum, Me.mainincchildmar_fami_pat_no_colum, Me.ChildmarnoDataGridViewTextBoxColumn3, Me.mainincchildmar_emergency_pat_no_colum})
+        Me.maininc_child_mar_datalist.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.mainincchildmar_fsno_colum, Me.mainincchildmar_hopeaidage_colum, Me.DataGridViewTextBoxColumn46, Me.mainincchildmar_hopeaidval_colum, Me.mainincchildmar_family_no_colum, Me.mainincchildmar_fami_pat_no_colum, Me.mainincchildmar_emergency_pat_no_colum, Me.ChildmarnoDataGridViewTextBoxColumn3, Me.IdDataGridViewTextBoxColumn38})
         Me.maininc_child_mar_datalist.DataSource = Me.Emechimartbl2BindingSource
         Me.maininc_child_mar_datalist.Location = New System.Drawing.Point(6, 38)
         Me.maininc_child_mar_datalist.Name = "maininc_child_mar_datalist"
@@ -4199,13 +4199,6 @@ Partial Class Form1
         Me.mainincchildmar_hopeaidval_colum.Name = "mainincchildmar_hopeaidval_colum"
         Me.mainincchildmar_hopeaidval_colum.Width = 60
         '
-        'IdDataGridViewTextBoxColumn38
-        '
-        Me.IdDataGridViewTextBoxColumn38.DataPropertyName = "id"
-        Me.IdDataGridViewTextBoxColumn38.HeaderText = "id"
-        Me.IdDataGridViewTextBoxColumn38.Name = "IdDataGridViewTextBoxColumn38"
-        Me.IdDataGridViewTextBoxColumn38.Visible = False
-        '
         'mainincchildmar_family_no_colum
         '
         Me.mainincchildmar_family_no_colum.DataPropertyName = "family_no"
@@ -4220,6 +4213,13 @@ Partial Class Form1
         Me.mainincchildmar_fami_pat_no_colum.Name = "mainincchildmar_fami_pat_no_colum"
         Me.mainincchildmar_fami_pat_no_colum.Visible = False
         '
+        'mainincchildmar_emergency_pat_no_colum
+        '
+        Me.mainincchildmar_emergency_pat_no_colum.DataPropertyName = "emergency_pat_no"
+        Me.mainincchildmar_emergency_pat_no_colum.HeaderText = "emergency_pat_no"
+        Me.mainincchildmar_emergency_pat_no_colum.Name = "mainincchildmar_emergency_pat_no_colum"
+        Me.mainincchildmar_emergency_pat_no_colum.Visible = False
+        '
         'ChildmarnoDataGridViewTextBoxColumn3
         '
         Me.ChildmarnoDataGridViewTextBoxColumn3.DataPropertyName = "child_mar_no"
@@ -4227,12 +4227,12 @@ Partial Class Form1
         Me.ChildmarnoDataGridViewTextBoxColumn3.Name = "ChildmarnoDataGridViewTextBoxColumn3"
         Me.ChildmarnoDataGridViewTextBoxColumn3.Visible = False
         '
-        'mainincchildmar_emergency_pat_no_colum
+        'IdDataGridViewTextBoxColumn38
         '
-        Me.mainincchildmar_emergency_pat_no_colum.DataPropertyName = "emergency_pat_no"
-        Me.mainincchildmar_emergency_pat_no_colum.HeaderText = "emergency_pat_no"
-        Me.mainincchildmar_emergency_pat_no_colum.Name = "mainincchildmar_emergency_pat_no_colum"
-        Me.mainincchildmar_emergency_pat_no_colum.Visible = False
+        Me.IdDataGridViewTextBoxColumn38.DataPropertyName = "id"
+        Me.IdDataGridViewTextBoxColumn38.HeaderText = "id"
+        Me.IdDataGridViewTextBoxColumn38.Name = "IdDataGridViewTextBoxColumn38"
+        Me.IdDataGridViewTextBoxColumn38.Visible = False
         '
         'maininc_child_mar_all_panel
         '
@@ -4350,7 +4350,7 @@ Partial Class Form1
         '
         Me.subinc_house_datalist.AllowUserToResizeRows = False
         Me.subinc_house_datalist.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.subinc_house_datalist.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.subinchouse_rentchangemno_colum, Me.subinchouse_rent_colum, Me.subinchouse_housingcosts_colum, Me.subinchouse_mortgageremrate_colum, Me.subinchouse_realestateno_colum, Me.subinchouse_hhitemmno_colum, Me.subinchouse_scheyear_colum, Me.subinchouse_scheloc_colum, Me.subinchouse_buildtypemno1_colum, Me.subinchouse_buildtypemno2_colum, Me.subinchouse_scheval_colum, Me.subinchouse_downpayment_colum, Me.subinchouse_houserepmno_colum, Me.subinchouse_payyear_colum, Me.subinchouse_interestrate_colum, Me.subinchouse_whoaid_colum, Me.subinchouse_aidval_colum, Me.subinchouse_propertytax_colum, Me.subinchouse_parkingfees_colum, Me.subinchouse_commonexpenses_colum, Me.subinchouse_insurace_colum, Me.subinchouse_allvalue_colum, Me.subinc_house_val, Me.subinc_house_all_val, Me.IdDataGridViewTextBoxColumn32, Me.subinchouse_family_no_colum, Me.subinchouse_fami_pat_no_colum, Me.subinchouse_emergency_pat_no_colum, Me.HousenoDataGridViewTextBoxColumn4, Me.HctypemnoDataGridViewTextBoxColumn4, Me.AllexpensesDataGridViewTextBoxColumn3})
+        Me.subinc_house_datalist.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.subinchouse_rentchangemno_colum, Me.subinchouse_rent_colum, Me.subinchouse_housingcosts_colum, Me.subinchouse_mortgageremrate_colum, Me.subinchouse_realestateno_colum, Me.subinchouse_hhitemmno_colum, Me.subinchouse_scheyear_colum, Me.subinchouse_scheloc_colum, Me.subinchouse_buildtypemno1_colum, Me.subinchouse_buildtypemno2_colum, Me.subinchouse_scheval_colum, Me.subinchouse_downpayment_colum, Me.subinchouse_houserepmno_colum, Me.subinchouse_payyear_colum, Me.subinchouse_interestrate_colum, Me.subinchouse_whoaid_colum, Me.subinchouse_aidval_colum, Me.subinchouse_propertytax_colum, Me.subinchouse_parkingfees_colum, Me.subinchouse_commonexpenses_colum, Me.subinchouse_insurace_colum, Me.subinchouse_allvalue_colum, Me.subinc_house_val, Me.subinc_house_all_val, Me.subinchouse_family_no_colum, Me.subinchouse_fami_pat_no_colum, Me.subinchouse_emergency_pat_no_colum, Me.IdDataGridViewTextBoxColumn32, Me.HousenoDataGridViewTextBoxColumn4, Me.HctypemnoDataGridViewTextBoxColumn4, Me.AllexpensesDataGridViewTextBoxColumn3})
         Me.subinc_house_datalist.DataSource = Me.Emehousetbl3BindingSource
         Me.subinc_house_datalist.Location = New System.Drawing.Point(6, 48)
         Me.subinc_house_datalist.Name = "subinc_house_datalist"
@@ -4541,13 +4541,6 @@ Partial Class Form1
         Me.subinc_house_all_val.Name = "subinc_house_all_val"
         Me.subinc_house_all_val.Width = 78
         '
-        'IdDataGridViewTextBoxColumn32
-        '
-        Me.IdDataGridViewTextBoxColumn32.DataPropertyName = "id"
-        Me.IdDataGridViewTextBoxColumn32.HeaderText = "id"
-        Me.IdDataGridViewTextBoxColumn32.Name = "IdDataGridViewTextBoxColumn32"
-        Me.IdDataGridViewTextBoxColumn32.Visible = False
-        '
         'subinchouse_family_no_colum
         '
         Me.subinchouse_family_no_colum.DataPropertyName = "family_no"
@@ -4568,6 +4561,13 @@ Partial Class Form1
         Me.subinchouse_emergency_pat_no_colum.HeaderText = "emergency_pat_no"
         Me.subinchouse_emergency_pat_no_colum.Name = "subinchouse_emergency_pat_no_colum"
         Me.subinchouse_emergency_pat_no_colum.Visible = False
+        '
+        'IdDataGridViewTextBoxColumn32
+        '
+        Me.IdDataGridViewTextBoxColumn32.DataPropertyName = "id"
+        Me.IdDataGridViewTextBoxColumn32.HeaderText = "id"
+        Me.IdDataGridViewTextBoxColumn32.Name = "IdDataGridViewTextBoxColumn32"
+        Me.IdDataGridViewTextBoxColumn32.Visible = False
         '
         'HousenoDataGridViewTextBoxColumn4
         '

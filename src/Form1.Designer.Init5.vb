@@ -43,7 +43,7 @@ Partial Class Form1
         '
         Me.subinc_child_mar_datalist.AllowUserToResizeRows = False
         Me.subinc_child_mar_datalist.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.subinc_child_mar_datalist.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.subincchildmar_fsno_colum, Me.subincchildmar_hopeaidage_colum, Me.DataGridViewTextBoxColumn45, Me.subincchildmar_hopeaidval_colum, Me.IdDataGridViewTextBoxColumn43, Me.subincchildmar_family_no_colum, Me.subincchildmar_fami_pat_no_colum, Me.ChildmarnoDataGridViewTextBoxColumn4, Me.subincchildmar_emergency_pat_no_colum})
+        Me.subinc_child_mar_datalist.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.subincchildmar_fsno_colum, Me.subincchildmar_hopeaidage_colum, Me.DataGridViewTextBoxColumn45, Me.subincchildmar_hopeaidval_colum, Me.subincchildmar_family_no_colum, Me.subincchildmar_fami_pat_no_colum, Me.subincchildmar_emergency_pat_no_colum, Me.ChildmarnoDataGridViewTextBoxColumn4, Me.IdDataGridViewTextBoxColumn43})
         Me.subinc_child_mar_datalist.DataSource = Me.Emechimartbl3BindingSource
         Me.subinc_child_mar_datalist.Location = New System.Drawing.Point(6, 38)
         Me.subinc_child_mar_datalist.Name = "subinc_child_mar_datalist"
@@ -82,13 +82,6 @@ Partial Class Form1
         Me.subincchildmar_hopeaidval_colum.Name = "subincchildmar_hopeaidval_colum"
         Me.subincchildmar_hopeaidval_colum.Width = 60
         '
-        'IdDataGridViewTextBoxColumn43
-        '
-        Me.IdDataGridViewTextBoxColumn43.DataPropertyName = "id"
-        Me.IdDataGridViewTextBoxColumn43.HeaderText = "id"
-        Me.IdDataGridViewTextBoxColumn43.Name = "IdDataGridViewTextBoxColumn43"
-        Me.IdDataGridViewTextBoxColumn43.Visible = False
-        '
         'subincchildmar_family_no_colum
         '
         Me.subincchildmar_family_no_colum.DataPropertyName = "family_no"
@@ -103,6 +96,13 @@ Partial Class Form1
         Me.subincchildmar_fami_pat_no_colum.Name = "subincchildmar_fami_pat_no_colum"
         Me.subincchildmar_fami_pat_no_colum.Visible = False
         '
+        'subincchildmar_emergency_pat_no_colum
+        '
+        Me.subincchildmar_emergency_pat_no_colum.DataPropertyName = "emergency_pat_no"
+        Me.subincchildmar_emergency_pat_no_colum.HeaderText = "emergency_pat_no"
+        Me.subincchildmar_emergency_pat_no_colum.Name = "subincchildmar_emergency_pat_no_colum"
+        Me.subincchildmar_emergency_pat_no_colum.Visible = False
+        '
         'ChildmarnoDataGridViewTextBoxColumn4
         '
         Me.ChildmarnoDataGridViewTextBoxColumn4.DataPropertyName = "child_mar_no"
@@ -110,12 +110,12 @@ Partial Class Form1
         Me.ChildmarnoDataGridViewTextBoxColumn4.Name = "ChildmarnoDataGridViewTextBoxColumn4"
         Me.ChildmarnoDataGridViewTextBoxColumn4.Visible = False
         '
-        'subincchildmar_emergency_pat_no_colum
+        'IdDataGridViewTextBoxColumn43
         '
-        Me.subincchildmar_emergency_pat_no_colum.DataPropertyName = "emergency_pat_no"
-        Me.subincchildmar_emergency_pat_no_colum.HeaderText = "emergency_pat_no"
-        Me.subincchildmar_emergency_pat_no_colum.Name = "subincchildmar_emergency_pat_no_colum"
-        Me.subincchildmar_emergency_pat_no_colum.Visible = False
+        Me.IdDataGridViewTextBoxColumn43.DataPropertyName = "id"
+        Me.IdDataGridViewTextBoxColumn43.HeaderText = "id"
+        Me.IdDataGridViewTextBoxColumn43.Name = "IdDataGridViewTextBoxColumn43"
+        Me.IdDataGridViewTextBoxColumn43.Visible = False
         '
         'subinc_child_mar_all_panel
         '
@@ -1095,7 +1095,7 @@ Partial Class Form1
         Me.eme_life_ins_yearall_label.Name = "eme_life_ins_yearall_label"
         Me.eme_life_ins_yearall_label.Size = New System.Drawing.Size(50, 12)
         Me.eme_life_ins_yearall_label.TabIndex = 0
-        Me.eme_life_ins_yearall_label.Text = "合計金額"
+        Me.eme_life_ins_yearall_label.Text = "年間合計"
         '
         'eme_life_ins_yearall
         '
@@ -1113,7 +1113,7 @@ Partial Class Form1
         Me.eme_life_ins_allyear_label.Name = "eme_life_ins_allyear_label"
         Me.eme_life_ins_allyear_label.Size = New System.Drawing.Size(50, 12)
         Me.eme_life_ins_allyear_label.TabIndex = 2
-        Me.eme_life_ins_allyear_label.Text = "年間合計"
+        Me.eme_life_ins_allyear_label.Text = "合計金額"
         '
         'eme_life_ins_allyear
         '
@@ -1334,7 +1334,7 @@ Partial Class Form1
         Me.eme_damage_ins_yearall_label.Name = "eme_damage_ins_yearall_label"
         Me.eme_damage_ins_yearall_label.Size = New System.Drawing.Size(50, 12)
         Me.eme_damage_ins_yearall_label.TabIndex = 0
-        Me.eme_damage_ins_yearall_label.Text = "合計金額"
+        Me.eme_damage_ins_yearall_label.Text = "年間合計"
         '
         'eme_damage_ins_yearall
         '
@@ -1352,7 +1352,7 @@ Partial Class Form1
         Me.eme_damage_ins_allyear_label.Name = "eme_damage_ins_allyear_label"
         Me.eme_damage_ins_allyear_label.Size = New System.Drawing.Size(50, 12)
         Me.eme_damage_ins_allyear_label.TabIndex = 2
-        Me.eme_damage_ins_allyear_label.Text = "年間合計"
+        Me.eme_damage_ins_allyear_label.Text = "合計金額"
         '
         'eme_damage_ins_allyear
         '
@@ -1388,7 +1388,7 @@ Partial Class Form1
         Me.eme_ins_allyearall_label.Name = "eme_ins_allyearall_label"
         Me.eme_ins_allyearall_label.Size = New System.Drawing.Size(50, 12)
         Me.eme_ins_allyearall_label.TabIndex = 0
-        Me.eme_ins_allyearall_label.Text = "年間合計"
+        Me.eme_ins_allyearall_label.Text = "合計金額"
         '
         'eme_ins_allyearall
         '
@@ -1406,7 +1406,7 @@ Partial Class Form1
         Me.eme_ins_yearall_label.Name = "eme_ins_yearall_label"
         Me.eme_ins_yearall_label.Size = New System.Drawing.Size(50, 12)
         Me.eme_ins_yearall_label.TabIndex = 2
-        Me.eme_ins_yearall_label.Text = "合計金額"
+        Me.eme_ins_yearall_label.Text = "年間合計"
         '
         'eme_ins_yearall
         '
@@ -1596,7 +1596,7 @@ Partial Class Form1
         Me.eme_re_interd_allyear_label.Name = "eme_re_interd_allyear_label"
         Me.eme_re_interd_allyear_label.Size = New System.Drawing.Size(50, 12)
         Me.eme_re_interd_allyear_label.TabIndex = 0
-        Me.eme_re_interd_allyear_label.Text = "年間合計"
+        Me.eme_re_interd_allyear_label.Text = "合計金額"
         '
         'eme_re_interd_allyear
         '
@@ -1623,7 +1623,7 @@ Partial Class Form1
         Me.eme_re_interd_yearall_label.Name = "eme_re_interd_yearall_label"
         Me.eme_re_interd_yearall_label.Size = New System.Drawing.Size(50, 12)
         Me.eme_re_interd_yearall_label.TabIndex = 3
-        Me.eme_re_interd_yearall_label.Text = "合計金額"
+        Me.eme_re_interd_yearall_label.Text = "年間合計"
         '
         'eme_re_interd_yearall
         '
@@ -1822,7 +1822,7 @@ Partial Class Form1
         Me.eme_tmp_income_allyear_label.Name = "eme_tmp_income_allyear_label"
         Me.eme_tmp_income_allyear_label.Size = New System.Drawing.Size(50, 12)
         Me.eme_tmp_income_allyear_label.TabIndex = 0
-        Me.eme_tmp_income_allyear_label.Text = "年間合計"
+        Me.eme_tmp_income_allyear_label.Text = "合計金額"
         '
         'eme_tmp_income_allyear
         '
@@ -1849,7 +1849,7 @@ Partial Class Form1
         Me.eme_tmp_income_yearall_label.Name = "eme_tmp_income_yearall_label"
         Me.eme_tmp_income_yearall_label.Size = New System.Drawing.Size(50, 12)
         Me.eme_tmp_income_yearall_label.TabIndex = 3
-        Me.eme_tmp_income_yearall_label.Text = "合計金額"
+        Me.eme_tmp_income_yearall_label.Text = "年間合計"
         '
         'eme_tmp_income_yearall
         '
@@ -2052,7 +2052,7 @@ Partial Class Form1
         Me.eme_ano_income_allyear_label.Name = "eme_ano_income_allyear_label"
         Me.eme_ano_income_allyear_label.Size = New System.Drawing.Size(50, 12)
         Me.eme_ano_income_allyear_label.TabIndex = 0
-        Me.eme_ano_income_allyear_label.Text = "年間合計"
+        Me.eme_ano_income_allyear_label.Text = "合計金額"
         '
         'eme_ano_income_allyear
         '
@@ -2079,7 +2079,7 @@ Partial Class Form1
         Me.eme_ano_income_yearall_label.Name = "eme_ano_income_yearall_label"
         Me.eme_ano_income_yearall_label.Size = New System.Drawing.Size(50, 12)
         Me.eme_ano_income_yearall_label.TabIndex = 3
-        Me.eme_ano_income_yearall_label.Text = "合計金額"
+        Me.eme_ano_income_yearall_label.Text = "年間合計"
         '
         'eme_ano_income_yearall
         '
@@ -2275,7 +2275,7 @@ Partial Class Form1
         Me.eme_soc_ins_allyear_label.Name = "eme_soc_ins_allyear_label"
         Me.eme_soc_ins_allyear_label.Size = New System.Drawing.Size(50, 12)
         Me.eme_soc_ins_allyear_label.TabIndex = 0
-        Me.eme_soc_ins_allyear_label.Text = "年間合計"
+        Me.eme_soc_ins_allyear_label.Text = "合計金額"
         '
         'eme_soc_ins_allyear
         '
@@ -2302,7 +2302,7 @@ Partial Class Form1
         Me.eme_soc_ins_yearall_label.Name = "eme_soc_ins_yearall_label"
         Me.eme_soc_ins_yearall_label.Size = New System.Drawing.Size(50, 12)
         Me.eme_soc_ins_yearall_label.TabIndex = 3
-        Me.eme_soc_ins_yearall_label.Text = "合計金額"
+        Me.eme_soc_ins_yearall_label.Text = "年間合計"
         '
         'eme_soc_ins_yearall
         '
@@ -2491,7 +2491,7 @@ Partial Class Form1
         Me.eme_tax_allyear_label.Name = "eme_tax_allyear_label"
         Me.eme_tax_allyear_label.Size = New System.Drawing.Size(50, 12)
         Me.eme_tax_allyear_label.TabIndex = 0
-        Me.eme_tax_allyear_label.Text = "年間合計"
+        Me.eme_tax_allyear_label.Text = "合計金額"
         '
         'eme_tax_allyear
         '
@@ -2518,7 +2518,7 @@ Partial Class Form1
         Me.eme_tax_yearall_label.Name = "eme_tax_yearall_label"
         Me.eme_tax_yearall_label.Size = New System.Drawing.Size(50, 12)
         Me.eme_tax_yearall_label.TabIndex = 3
-        Me.eme_tax_yearall_label.Text = "合計金額"
+        Me.eme_tax_yearall_label.Text = "年間合計"
         '
         'eme_tax_yearall
         '
@@ -2565,7 +2565,7 @@ Partial Class Form1
         Me.eme_income_tab_allyear_label.Name = "eme_income_tab_allyear_label"
         Me.eme_income_tab_allyear_label.Size = New System.Drawing.Size(50, 12)
         Me.eme_income_tab_allyear_label.TabIndex = 0
-        Me.eme_income_tab_allyear_label.Text = "年間合計"
+        Me.eme_income_tab_allyear_label.Text = "合計金額"
         '
         'eme_income_tab_allyear
         '
@@ -2592,7 +2592,7 @@ Partial Class Form1
         Me.eme_income_tab_yearall_label.Name = "eme_income_tab_yearall_label"
         Me.eme_income_tab_yearall_label.Size = New System.Drawing.Size(50, 12)
         Me.eme_income_tab_yearall_label.TabIndex = 3
-        Me.eme_income_tab_yearall_label.Text = "合計金額"
+        Me.eme_income_tab_yearall_label.Text = "年間合計"
         '
         'eme_income_tab_yearall
         '
@@ -3096,14 +3096,14 @@ Partial Class Form1
         Me.loan_allyear_label.AutoSize = True
         Me.loan_allyear_label.Location = New System.Drawing.Point(77, 22)
         Me.loan_allyear_label.Name = "loan_allyear_label"
-        Me.loan_allyear_label.Size = New System.Drawing.Size(50, 12)
+        Me.loan_allyear_label.Size = New System.Drawing.Size(62, 12)
         Me.loan_allyear_label.TabIndex = 1
-        Me.loan_allyear_label.Text = "年間合計"
+        Me.loan_allyear_label.Text = "ローン合計"
         '
         'loan_allyear_text
         '
         Me.loan_allyear_text.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Fampattblf1BindingSource, "loan_all", True))
-        Me.loan_allyear_text.Location = New System.Drawing.Point(129, 18)
+        Me.loan_allyear_text.Location = New System.Drawing.Point(141, 18)
         Me.loan_allyear_text.Name = "loan_allyear_text"
         Me.loan_allyear_text.ReadOnly = True
         Me.loan_allyear_text.Size = New System.Drawing.Size(90, 19)
@@ -3405,7 +3405,7 @@ Partial Class Form1
         Me.life_ins_allyear_label.Name = "life_ins_allyear_label"
         Me.life_ins_allyear_label.Size = New System.Drawing.Size(50, 12)
         Me.life_ins_allyear_label.TabIndex = 0
-        Me.life_ins_allyear_label.Text = "年間合計"
+        Me.life_ins_allyear_label.Text = "合計金額"
         '
         'life_ins_allyear
         '
@@ -3432,7 +3432,7 @@ Partial Class Form1
         Me.life_ins_yearall_label.Name = "life_ins_yearall_label"
         Me.life_ins_yearall_label.Size = New System.Drawing.Size(50, 12)
         Me.life_ins_yearall_label.TabIndex = 3
-        Me.life_ins_yearall_label.Text = "合計金額"
+        Me.life_ins_yearall_label.Text = "年間合計"
         '
         'life_ins_yearall
         '
@@ -3639,7 +3639,7 @@ Partial Class Form1
         Me.damage_ins_allyear_label.Name = "damage_ins_allyear_label"
         Me.damage_ins_allyear_label.Size = New System.Drawing.Size(50, 12)
         Me.damage_ins_allyear_label.TabIndex = 0
-        Me.damage_ins_allyear_label.Text = "年間合計"
+        Me.damage_ins_allyear_label.Text = "合計金額"
         '
         'damage_ins_allyear
         '
@@ -3666,7 +3666,7 @@ Partial Class Form1
         Me.damage_ins_yearall_label.Name = "damage_ins_yearall_label"
         Me.damage_ins_yearall_label.Size = New System.Drawing.Size(50, 12)
         Me.damage_ins_yearall_label.TabIndex = 3
-        Me.damage_ins_yearall_label.Text = "合計金額"
+        Me.damage_ins_yearall_label.Text = "年間合計"
         '
         'damage_ins_yearall
         '
@@ -3713,7 +3713,7 @@ Partial Class Form1
         Me.ins_yearall_label.Name = "ins_yearall_label"
         Me.ins_yearall_label.Size = New System.Drawing.Size(50, 12)
         Me.ins_yearall_label.TabIndex = 0
-        Me.ins_yearall_label.Text = "合計金額"
+        Me.ins_yearall_label.Text = "年間合計"
         '
         'ins_yearall
         '
@@ -3740,7 +3740,7 @@ Partial Class Form1
         Me.ins_allyear_label.Name = "ins_allyear_label"
         Me.ins_allyear_label.Size = New System.Drawing.Size(50, 12)
         Me.ins_allyear_label.TabIndex = 3
-        Me.ins_allyear_label.Text = "年間合計"
+        Me.ins_allyear_label.Text = "合計金額"
         '
         'ins_allyear
         '
