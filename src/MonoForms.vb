@@ -2,8 +2,8 @@
 ''' Mono の Windows フォームで、.NET と振る舞いが違う所を合わせる。各フォームの Load から Adjust を呼ぶ。
 ''' ・DataGridView は、一覧が空の時に行が入ると、最初の行の代わりに追加用の行を選んで新しい行を作り、読み込んだ
 '''   行を表示しない。空になった一覧に最初の行が入るまでは追加用の行を隠す。
-''' ・DataGridView の追加用の行に入っても DefaultValuesNeeded が起きず、空の行が一つ余計に確定する。また CellEndEdit の後も
-'''   編集を終える処理が続くので、CellEndEdit で一覧を読み直すと落ちる。
+''' ・DataGridView の追加用の行に入っても DefaultValuesNeeded が起きず、行を二つ足して先の空の行を確定してしまう。また
+'''   CellEndEdit の後も編集を終える処理が続くので、CellEndEdit で一覧を読み直すと落ちる。
 ''' ・ContainerControl.Validate は何もしないので、.NET と同じく、フォーカスを離れる入力欄の値をデータに書き込む
 '''   Validate を用意する（フォームの Validate から呼ぶ）。
 ''' ・ShowDialog で開いた画面を Visible = False で隠しても ShowDialog が終わらず、呼び出し元が使えないままになる。
@@ -20,6 +20,7 @@ Module MonoForms
     Private ReadOnly eventsProperty As Reflection.PropertyInfo = GetType(System.ComponentModel.Component).GetProperty("Events", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
     Private ReadOnly cellEndEditKey As Object = GetType(DataGridView).GetField("CellEndEditEvent", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static)?.GetValue(Nothing)
     Private ReadOnly newRowEditing As Reflection.FieldInfo = GetType(DataGridView).GetField("new_row_editing", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+    Private ReadOnly prepareEditingRow As Reflection.MethodInfo = GetType(DataGridView).GetMethod("PrepareEditingRow", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
     Private ReadOnly defaultValuesNeeded As Reflection.MethodInfo = GetType(DataGridView).GetMethod("OnDefaultValuesNeeded", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
 
     Public Sub Adjust(ByVal form As Form, Optional ByVal parent As Control = Nothing)
@@ -62,11 +63,16 @@ Module MonoForms
                         End If
                     End Sub
                 AddHandler grid.Enter, Sub(sender As Object, e As EventArgs) If hidden Then hidden = False : grid.AllowUserToAddRows = True
-                '追加用の行に入った時、Mono は DefaultValuesNeeded を起こさず、行を二つ足して先の空の行を確定してしまう。
-                '.NET と同じく入った行に既定値を入れ、空のまま確定した行は保存しない（次の読込で消える）
-                Dim blank As New HashSet(Of DataRow)
+                '追加用の行に入った時、Mono は DefaultValuesNeeded を起こさない。また追加用の行を外す所で新しい行の編集を
+                '取り消し、足した行を追加用の行と見てもう一度行を足すので、先の空の行が確定して選ばれたままになる（そこで
+                '選んだ値は保存されず、行の番号も一つずれる）。.NET と同じく、入った行一つを新しい行にして既定値を入れ、
+                'その下に追加用の行を置く
                 Dim newRowColumn As Integer = -1
                 AddHandler grid.CellEnter, Sub(sender As Object, e As DataGridViewCellEventArgs) If newRowColumn < 0 AndAlso e.RowIndex = grid.NewRowIndex Then newRowColumn = e.ColumnIndex
+                AddHandler grid.CellEnter,
+                    Sub(sender As Object, e As DataGridViewCellEventArgs)
+                        If e.RowIndex >= 0 AndAlso e.RowIndex = grid.NewRowIndex AndAlso grid.Rows(e.RowIndex).DataBoundItem IsNot Nothing Then newRowEditing.SetValue(grid, True)
+                    End Sub
                 AddHandler grid.UserAddedRow,
                     Sub(sender As Object, e As DataGridViewRowEventArgs)
                         If grid.CurrentRow Is Nothing Then Exit Sub
@@ -78,14 +84,11 @@ Module MonoForms
                                 newRowColumn = -1
                             End Sub))
                         defaultValuesNeeded.Invoke(grid, New Object() {New DataGridViewRowEventArgs(grid.CurrentRow)})
-                        Dim current As DataRowView = TryCast(grid.CurrentRow.DataBoundItem, DataRowView)
-                        For Each v As DataRowView In bs.List.OfType(Of DataRowView).ToList()
-                            If (current Is Nothing OrElse v.Row IsNot current.Row) AndAlso v.Row.RowState = DataRowState.Added AndAlso
-                                v.Row.Table.Columns.Cast(Of DataColumn).All(Function(col) col.AutoIncrement OrElse v.Row(col).Equals(col.DefaultValue)) Then
-                                v.Row.AcceptChanges()
-                                blank.Add(v.Row)
-                            End If
-                        Next
+                        If grid.NewRowIndex >= 0 AndAlso grid.Rows(grid.NewRowIndex).DataBoundItem IsNot Nothing Then
+                            newRowEditing.SetValue(grid, False)
+                            prepareEditingRow.Invoke(grid, New Object() {False, False})
+                            newRowEditing.SetValue(grid, True)
+                        End If
                     End Sub
                 'Mono は CellEndEdit の後も編集を終える処理を続けるので、そこで一覧を読み直す（CellEndEdit で保存して Fill
                 'する）と消えた行を使って落ちる。フォームの CellEndEdit は編集を終えてから呼び、読み直した後、選んでいた
@@ -101,11 +104,6 @@ Module MonoForms
                                     Dim cell As DataGridViewCell = grid.CurrentCell
                                     Dim x As Integer = If(cell Is Nothing, -1, cell.ColumnIndex)
                                     Dim y As Integer = If(cell Is Nothing OrElse cell.RowIndex = grid.NewRowIndex, -1, cell.RowIndex)
-                                    '空のまま確定した行は読み直すと消えるので、その分上に戻す
-                                    If y > 0 Then y -= grid.Rows.Cast(Of DataGridViewRow).Take(y).Count(Function(r) TypeOf r.DataBoundItem Is DataRowView AndAlso blank.Contains(CType(r.DataBoundItem, DataRowView).Row))
-                                    '空の行にフォームが書いた値（.NET では入った行に書く値。住宅の「現在のまま」など）も保存しない
-                                    For Each r As DataRow In blank.Where(Function(b) b.RowState = DataRowState.Modified).ToList() : r.AcceptChanges() : Next
-                                    blank.Clear()
                                     Dim add As Boolean = grid.AllowUserToAddRows
                                     grid.AllowUserToAddRows = False
                                     endEdit(sender, e)

@@ -72,6 +72,13 @@ Public Class Form1JobsBTests
         Application.DoEvents()
     End Sub
 
+    '一覧のセルをマウスで押す（利用者と同じく、押した所のセルに入る）
+    Private Shared Sub ClickCell(ByVal g As DataGridView, ByVal col As Integer, ByVal row As Integer)
+        Dim r = g.GetCellDisplayRectangle(col, row, False)
+        GetType(DataGridView).GetMethod("OnMouseDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(g, New Object() {New MouseEventArgs(MouseButtons.Left, 1, r.X + 5, r.Y + r.Height \ 2, 0)})
+        Application.DoEvents()
+    End Sub
+
     '入力欄に入れて、次の入力欄へ移る
     Private Shared Sub Type(ByVal box As Control, ByVal text As String, ByVal [next] As Control)
         box.Focus()
@@ -251,6 +258,30 @@ Public Class Form1JobsBTests
         Assert.Equal(100000, CInt(Scalar("SELECT care_u65_val FROM arrd_found_tbl WHERE family_no = 1 AND fami_pat_no = 1 AND emergency_pat_no = 3")))
         Assert.Equal(care, CInt(Scalar("SELECT care_val1 FROM arrd_found_tbl WHERE family_no = 1 AND fami_pat_no = 1 AND emergency_pat_no = 3")))
         Assert.Equal(0, CInt(Scalar("SELECT care_val1 FROM arrd_found_tbl WHERE family_no = 1 AND fami_pat_no = 1 AND emergency_pat_no = 4")))
+    End Sub
+
+    <Fact>
+    Public Sub J25_scenario_child_support_child_picked_in_the_new_row_is_stored()
+        AddChild(2, "山田 一郎", "子供１", "2015/06/10", 8)
+        Dim f = OpenForm1()
+        SelectTab(f, f.maineme_child_lifeeve_tab)
+        Dim g As DataGridView = f.maineme_child_mar_datalist
+        '追加用の行のお子様を押して行に入り、選ばれて見えるセルを押して一覧（F4）から選び、援助年齢へ移る
+        ClickCell(g, 0, g.NewRowIndex)
+        ClickCell(g, 0, g.SelectedCells(0).RowIndex)
+        g.BeginEdit(True)
+        Dim combo As ComboBox = g.EditingControl
+        combo.SelectedIndex = combo.FindStringExact("山田 一郎")
+        combo.DroppedDown = False
+        ClickCell(g, 1, g.CurrentCell.RowIndex)
+        TypeCell(g, "hope_aid_age", g.CurrentCell.RowIndex, "20")
+
+        Dim where As String = " FROM eme_chi_mar_tbl WHERE family_no = 1 AND fami_pat_no = 1 AND emergency_pat_no = 1"
+        Assert.Equal(1, CInt(Scalar("SELECT COUNT(*)" & where)))
+        Assert.Equal("山田 一郎", Scalar("SELECT child_mar_fs_no" & where).ToString())
+        '基準年2024年に8歳、20歳になる年
+        Assert.Equal(2036, CInt(Scalar("SELECT hope_aid_year" & where)))
+        Assert.True(g.AllowUserToAddRows)
     End Sub
 
     <Fact>
