@@ -3,7 +3,8 @@
 ''' ・DataGridView は、一覧が空の時に行が入ると、最初の行の代わりに追加用の行を選んで新しい行を作り、読み込んだ
 '''   行を表示しない。空になった一覧に最初の行が入るまでは追加用の行を隠す。
 ''' ・DataGridView の追加用の行に入っても DefaultValuesNeeded が起きず、行を二つ足して先の空の行を確定してしまう。また
-'''   CellEndEdit の後も編集を終える処理が続くので、CellEndEdit で一覧を読み直すと落ちる。
+'''   CellEndEdit の後も編集を終える処理が続くので、CellEndEdit で一覧を読み直すと落ちる。新しい行を確定するともう一度
+'''   行を足して空の行を残し、読み直した一覧の最後の行を表示しない。
 ''' ・ContainerControl.Validate は何もしないので、.NET と同じく、フォーカスを離れる入力欄の値をデータに書き込む
 '''   Validate を用意する（フォームの Validate から呼ぶ）。
 ''' ・ShowDialog で開いた画面を Visible = False で隠しても ShowDialog が終わらず、呼び出し元が使えないままになる。
@@ -22,6 +23,7 @@ Module MonoForms
     Private ReadOnly newRowEditing As Reflection.FieldInfo = GetType(DataGridView).GetField("new_row_editing", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
     Private ReadOnly prepareEditingRow As Reflection.MethodInfo = GetType(DataGridView).GetMethod("PrepareEditingRow", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
     Private ReadOnly defaultValuesNeeded As Reflection.MethodInfo = GetType(DataGridView).GetMethod("OnDefaultValuesNeeded", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+    Private ReadOnly removeRowAt As Reflection.MethodInfo = GetType(DataGridViewRowCollection).GetMethod("RemoveAtInternal", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
 
     Public Sub Adjust(ByVal form As Form, Optional ByVal parent As Control = Nothing)
         If parent Is Nothing Then
@@ -60,6 +62,11 @@ Module MonoForms
                             grid.AllowUserToAddRows = True
                             Dim first As DataGridViewColumn = grid.Columns.GetFirstColumn(DataGridViewElementStates.Visible)
                             If first IsNot Nothing Then grid.CurrentCell = grid.Rows(0).Cells(first.Index)
+                        ElseIf e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso grid.Rows.Count - If(grid.NewRowIndex >= 0, 1, 0) > bs.Count Then
+                            '新しい行を確定すると Mono はもう一度行を足し、空の行が残る。新しい行の編集も終わらないので、一覧を
+                            '読み直すと最後の行を追加用の行と見て表示しない。足した行を外し、新しい行の編集を終える
+                            removeRowAt.Invoke(grid.Rows, New Object() {grid.Rows.Count - 1})
+                            newRowEditing.SetValue(grid, False)
                         End If
                     End Sub
                 AddHandler grid.Enter, Sub(sender As Object, e As EventArgs) If hidden Then hidden = False : grid.AllowUserToAddRows = True

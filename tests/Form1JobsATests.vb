@@ -125,6 +125,28 @@ Public Class Form1JobsATests
     End Sub
 
     <Fact>
+    Public Sub J12_family_member_added_in_the_grid_stays_listed_after_another_tab()
+        Dim f = OpenForm1()
+        Dim g = f.profile_family_datalist
+        '追加用の行に家族を入れて行を離れると、空の行は残らない
+        Assert.True(TypeCell(g, 0, g.NewRowIndex, "山田 花子"))
+        g.CurrentCell = g(0, 0)
+        Application.DoEvents()
+        Assert.Equal(3, g.RowCount)
+        Assert.Equal(2, g.NewRowIndex)
+
+        '支出のタブで食費を入れて（家族も保存される）プロフィールに戻っても、二人と追加用の行が並ぶ
+        SelectTab(f, f.pay_tab)
+        f.Food_budgetTextBox.Focus()
+        f.Food_budgetTextBox.Text = "6"
+        RaiseValidated(f.Food_budgetTextBox)
+        SelectTab(f, f.profile_tab)
+        Assert.Equal(1L, Scalar("SELECT count(*) FROM fam_stru_tbl WHERE family_no = 1 AND fami_pat_no = 1 AND fam_name = '山田 花子'"))
+        Assert.Equal(3, g.RowCount)
+        Assert.Equal("山田 花子", g(0, 1).Value)
+    End Sub
+
+    <Fact>
     Public Sub J13_plan_check_boxes_write_the_pattern_and_the_scenario()
         Dim f = OpenForm1()
 
