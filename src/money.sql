@@ -1018,6 +1018,24 @@ CREATE TABLE fam_stru_tbl (
     age INTEGER,
     fam_stru_no INTEGER
 );
+-- 年齢 (age) is worked out, not entered: the member's full years on the pattern's base date (yyyy/m/d).
+-- fam_stru_tbl's DataTable has it read-only; the triggers keep it when a birthday or a base date is saved.
+CREATE VIEW fam_stru_age AS
+SELECT s.id, CAST(p.base_date AS INTEGER) - CAST(s.fam_birthday AS INTEGER)
+    - (CAST(substr(p.base_date, 6) AS INTEGER) * 100 + CAST(substr(p.base_date, instr(substr(p.base_date, 6), '/') + 6) AS INTEGER)
+       < CAST(substr(s.fam_birthday, 6) AS INTEGER) * 100 + CAST(substr(s.fam_birthday, instr(substr(s.fam_birthday, 6), '/') + 6) AS INTEGER)) AS age
+FROM fam_stru_tbl s JOIN fam_pat_tbl p ON p.family_no = s.family_no AND p.fami_pat_no = s.fami_pat_no
+WHERE s.fam_birthday LIKE '____/%/%' AND p.base_date LIKE '____/%/%';
+CREATE TRIGGER fam_stru_tbl_age_insert AFTER INSERT ON fam_stru_tbl BEGIN
+    UPDATE fam_stru_tbl SET age = COALESCE((SELECT a.age FROM fam_stru_age a WHERE a.id = NEW.id), age) WHERE id = NEW.id;
+END;
+CREATE TRIGGER fam_stru_tbl_age_update AFTER UPDATE OF fam_birthday ON fam_stru_tbl BEGIN
+    UPDATE fam_stru_tbl SET age = COALESCE((SELECT a.age FROM fam_stru_age a WHERE a.id = NEW.id), age) WHERE id = NEW.id;
+END;
+CREATE TRIGGER fam_pat_tbl_age_update AFTER UPDATE OF base_date ON fam_pat_tbl BEGIN
+    UPDATE fam_stru_tbl SET age = COALESCE((SELECT a.age FROM fam_stru_age a WHERE a.id = fam_stru_tbl.id), age)
+    WHERE family_no = NEW.family_no AND fami_pat_no = NEW.fami_pat_no;
+END;
 CREATE TABLE family_tbl (
     id INTEGER PRIMARY KEY AUTOINCREMENT,
     family_no INTEGER,

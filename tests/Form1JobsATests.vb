@@ -130,6 +130,9 @@ Public Class Form1JobsATests
         Dim g = f.profile_family_datalist
         '追加用の行に家族を入れて行を離れると、空の行は残らない
         Assert.True(TypeCell(g, 0, g.NewRowIndex, "山田 花子"))
+        Assert.True(TypeCell(g, 1, 1, "配偶者"))
+        Assert.True(TypeCell(g, 2, 1, "1982/04/02"))
+        Assert.True(TypeCell(g, 5, 1, "女"))
         g.CurrentCell = g(0, 0)
         Application.DoEvents()
         Assert.Equal(3, g.RowCount)
@@ -144,6 +147,10 @@ Public Class Form1JobsATests
         Assert.Equal(1L, Scalar("SELECT count(*) FROM fam_stru_tbl WHERE family_no = 1 AND fami_pat_no = 1 AND fam_name = '山田 花子'"))
         Assert.Equal(3, g.RowCount)
         Assert.Equal("山田 花子", g(0, 1).Value)
+        '年齢は入れず、基準日 2024/04/01 の満年齢になり、家族の欄に出る
+        Assert.Equal(41L, Scalar("SELECT age FROM fam_stru_tbl WHERE fam_name = '山田 花子'"))
+        f.family_status_list()
+        Assert.Equal("山田 花子様(41)", f.name_fam2.Text)
     End Sub
 
     <Fact>
