@@ -2980,6 +2980,7 @@ Partial Class Form1
         '
         'chi_edu_fs_age_label1
         '
+        Me.chi_edu_fs_age_label1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Child_edu_tbl1BindingSource, "age", True))
         Me.chi_edu_fs_age_label1.AutoSize = True
         Me.chi_edu_fs_age_label1.Location = New System.Drawing.Point(183, 8)
         Me.chi_edu_fs_age_label1.Name = "chi_edu_fs_age_label1"
@@ -3462,6 +3463,7 @@ Partial Class Form1
         '
         'chi_edu_fs_age_label2
         '
+        Me.chi_edu_fs_age_label2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Child_edu_tbl2BindingSource, "age", True))
         Me.chi_edu_fs_age_label2.AutoSize = True
         Me.chi_edu_fs_age_label2.Location = New System.Drawing.Point(183, 8)
         Me.chi_edu_fs_age_label2.Name = "chi_edu_fs_age_label2"
@@ -3954,6 +3956,7 @@ Partial Class Form1
         '
         'chi_edu_fs_age_label3
         '
+        Me.chi_edu_fs_age_label3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Child_edu_tbl3BindingSource, "age", True))
         Me.chi_edu_fs_age_label3.AutoSize = True
         Me.chi_edu_fs_age_label3.Location = New System.Drawing.Point(183, 8)
         Me.chi_edu_fs_age_label3.Name = "chi_edu_fs_age_label3"
@@ -4446,6 +4449,7 @@ Partial Class Form1
         '
         'chi_edu_fs_age_label4
         '
+        Me.chi_edu_fs_age_label4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Child_edu_tbl4BindingSource, "age", True))
         Me.chi_edu_fs_age_label4.AutoSize = True
         Me.chi_edu_fs_age_label4.Location = New System.Drawing.Point(183, 8)
         Me.chi_edu_fs_age_label4.Name = "chi_edu_fs_age_label4"
@@ -4938,6 +4942,7 @@ Partial Class Form1
         '
         'chi_edu_fs_age_label5
         '
+        Me.chi_edu_fs_age_label5.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Child_edu_tbl5BindingSource, "age", True))
         Me.chi_edu_fs_age_label5.AutoSize = True
         Me.chi_edu_fs_age_label5.Location = New System.Drawing.Point(183, 8)
         Me.chi_edu_fs_age_label5.Name = "chi_edu_fs_age_label5"
@@ -5430,6 +5435,7 @@ Partial Class Form1
         '
         'chi_edu_fs_age_label6
         '
+        Me.chi_edu_fs_age_label6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Child_edu_tbl6BindingSource, "age", True))
         Me.chi_edu_fs_age_label6.AutoSize = True
         Me.chi_edu_fs_age_label6.Location = New System.Drawing.Point(183, 8)
         Me.chi_edu_fs_age_label6.Name = "chi_edu_fs_age_label6"
@@ -5922,6 +5928,7 @@ Partial Class Form1
         '
         'chi_edu_fs_age_label7
         '
+        Me.chi_edu_fs_age_label7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Child_edu_tbl7BindingSource, "age", True))
         Me.chi_edu_fs_age_label7.AutoSize = True
         Me.chi_edu_fs_age_label7.Location = New System.Drawing.Point(183, 8)
         Me.chi_edu_fs_age_label7.Name = "chi_edu_fs_age_label7"
@@ -6414,6 +6421,7 @@ Partial Class Form1
         '
         'chi_edu_fs_age_label8
         '
+        Me.chi_edu_fs_age_label8.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Child_edu_tbl8BindingSource, "age", True))
         Me.chi_edu_fs_age_label8.AutoSize = True
         Me.chi_edu_fs_age_label8.Location = New System.Drawing.Point(183, 8)
         Me.chi_edu_fs_age_label8.Name = "chi_edu_fs_age_label8"
@@ -8434,6 +8442,7 @@ Partial Class Form1
         '
         'maineme_chi_edu_fs_age_label1
         '
+        Me.maineme_chi_edu_fs_age_label1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_1BindingSource, "age", True))
         Me.maineme_chi_edu_fs_age_label1.AutoSize = True
         Me.maineme_chi_edu_fs_age_label1.Location = New System.Drawing.Point(183, 8)
         Me.maineme_chi_edu_fs_age_label1.Name = "maineme_chi_edu_fs_age_label1"
@@ -8926,6 +8935,7 @@ Partial Class Form1
         '
         'maineme_chi_edu_fs_age_label2
         '
+        Me.maineme_chi_edu_fs_age_label2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_2BindingSource, "age", True))
         Me.maineme_chi_edu_fs_age_label2.AutoSize = True
         Me.maineme_chi_edu_fs_age_label2.Location = New System.Drawing.Point(183, 8)
         Me.maineme_chi_edu_fs_age_label2.Name = "maineme_chi_edu_fs_age_label2"

@@ -125,6 +125,7 @@ Partial Class Form1
         '
         'maineme_chi_edu_fs_age_label3
         '
+        Me.maineme_chi_edu_fs_age_label3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_3BindingSource, "age", True))
         Me.maineme_chi_edu_fs_age_label3.AutoSize = True
         Me.maineme_chi_edu_fs_age_label3.Location = New System.Drawing.Point(183, 8)
         Me.maineme_chi_edu_fs_age_label3.Name = "maineme_chi_edu_fs_age_label3"
@@ -617,6 +618,7 @@ Partial Class Form1
         '
         'maineme_chi_edu_fs_age_label4
         '
+        Me.maineme_chi_edu_fs_age_label4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_4BindingSource, "age", True))
         Me.maineme_chi_edu_fs_age_label4.AutoSize = True
         Me.maineme_chi_edu_fs_age_label4.Location = New System.Drawing.Point(183, 8)
         Me.maineme_chi_edu_fs_age_label4.Name = "maineme_chi_edu_fs_age_label4"
@@ -1109,6 +1111,7 @@ Partial Class Form1
         '
         'maineme_chi_edu_fs_age_label5
         '
+        Me.maineme_chi_edu_fs_age_label5.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_5BindingSource, "age", True))
         Me.maineme_chi_edu_fs_age_label5.AutoSize = True
         Me.maineme_chi_edu_fs_age_label5.Location = New System.Drawing.Point(183, 8)
         Me.maineme_chi_edu_fs_age_label5.Name = "maineme_chi_edu_fs_age_label5"
@@ -1601,6 +1604,7 @@ Partial Class Form1
         '
         'maineme_chi_edu_fs_age_label6
         '
+        Me.maineme_chi_edu_fs_age_label6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_6BindingSource, "age", True))
         Me.maineme_chi_edu_fs_age_label6.AutoSize = True
         Me.maineme_chi_edu_fs_age_label6.Location = New System.Drawing.Point(183, 8)
         Me.maineme_chi_edu_fs_age_label6.Name = "maineme_chi_edu_fs_age_label6"
@@ -2093,6 +2097,7 @@ Partial Class Form1
         '
         'maineme_chi_edu_fs_age_label7
         '
+        Me.maineme_chi_edu_fs_age_label7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_7BindingSource, "age", True))
         Me.maineme_chi_edu_fs_age_label7.AutoSize = True
         Me.maineme_chi_edu_fs_age_label7.Location = New System.Drawing.Point(183, 8)
         Me.maineme_chi_edu_fs_age_label7.Name = "maineme_chi_edu_fs_age_label7"
@@ -2585,6 +2590,7 @@ Partial Class Form1
         '
         'maineme_chi_edu_fs_age_label8
         '
+        Me.maineme_chi_edu_fs_age_label8.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl1_8BindingSource, "age", True))
         Me.maineme_chi_edu_fs_age_label8.AutoSize = True
         Me.maineme_chi_edu_fs_age_label8.Location = New System.Drawing.Point(183, 8)
         Me.maineme_chi_edu_fs_age_label8.Name = "maineme_chi_edu_fs_age_label8"
@@ -4250,6 +4256,7 @@ Partial Class Form1
         '
         'subeme_chi_edu_fs_age_label1
         '
+        Me.subeme_chi_edu_fs_age_label1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_1BindingSource, "age", True))
         Me.subeme_chi_edu_fs_age_label1.AutoSize = True
         Me.subeme_chi_edu_fs_age_label1.Location = New System.Drawing.Point(183, 8)
         Me.subeme_chi_edu_fs_age_label1.Name = "subeme_chi_edu_fs_age_label1"
@@ -4732,6 +4739,7 @@ Partial Class Form1
         '
         'subeme_chi_edu_fs_age_label2
         '
+        Me.subeme_chi_edu_fs_age_label2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_2BindingSource, "age", True))
         Me.subeme_chi_edu_fs_age_label2.AutoSize = True
         Me.subeme_chi_edu_fs_age_label2.Location = New System.Drawing.Point(183, 8)
         Me.subeme_chi_edu_fs_age_label2.Name = "subeme_chi_edu_fs_age_label2"
@@ -5224,6 +5232,7 @@ Partial Class Form1
         '
         'subeme_chi_edu_fs_age_label3
         '
+        Me.subeme_chi_edu_fs_age_label3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_3BindingSource, "age", True))
         Me.subeme_chi_edu_fs_age_label3.AutoSize = True
         Me.subeme_chi_edu_fs_age_label3.Location = New System.Drawing.Point(183, 8)
         Me.subeme_chi_edu_fs_age_label3.Name = "subeme_chi_edu_fs_age_label3"
@@ -5716,6 +5725,7 @@ Partial Class Form1
         '
         'subeme_chi_edu_fs_age_label4
         '
+        Me.subeme_chi_edu_fs_age_label4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_4BindingSource, "age", True))
         Me.subeme_chi_edu_fs_age_label4.AutoSize = True
         Me.subeme_chi_edu_fs_age_label4.Location = New System.Drawing.Point(183, 8)
         Me.subeme_chi_edu_fs_age_label4.Name = "subeme_chi_edu_fs_age_label4"
@@ -6208,6 +6218,7 @@ Partial Class Form1
         '
         'subeme_chi_edu_fs_age_label5
         '
+        Me.subeme_chi_edu_fs_age_label5.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_5BindingSource, "age", True))
         Me.subeme_chi_edu_fs_age_label5.AutoSize = True
         Me.subeme_chi_edu_fs_age_label5.Location = New System.Drawing.Point(183, 8)
         Me.subeme_chi_edu_fs_age_label5.Name = "subeme_chi_edu_fs_age_label5"
@@ -6700,6 +6711,7 @@ Partial Class Form1
         '
         'subeme_chi_edu_fs_age_label6
         '
+        Me.subeme_chi_edu_fs_age_label6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_6BindingSource, "age", True))
         Me.subeme_chi_edu_fs_age_label6.AutoSize = True
         Me.subeme_chi_edu_fs_age_label6.Location = New System.Drawing.Point(183, 8)
         Me.subeme_chi_edu_fs_age_label6.Name = "subeme_chi_edu_fs_age_label6"
@@ -7192,6 +7204,7 @@ Partial Class Form1
         '
         'subeme_chi_edu_fs_age_label7
         '
+        Me.subeme_chi_edu_fs_age_label7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_7BindingSource, "age", True))
         Me.subeme_chi_edu_fs_age_label7.AutoSize = True
         Me.subeme_chi_edu_fs_age_label7.Location = New System.Drawing.Point(183, 8)
         Me.subeme_chi_edu_fs_age_label7.Name = "subeme_chi_edu_fs_age_label7"
@@ -7684,6 +7697,7 @@ Partial Class Form1
         '
         'subeme_chi_edu_fs_age_label8
         '
+        Me.subeme_chi_edu_fs_age_label8.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl2_8BindingSource, "age", True))
         Me.subeme_chi_edu_fs_age_label8.AutoSize = True
         Me.subeme_chi_edu_fs_age_label8.Location = New System.Drawing.Point(183, 8)
         Me.subeme_chi_edu_fs_age_label8.Name = "subeme_chi_edu_fs_age_label8"

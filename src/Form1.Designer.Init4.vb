@@ -225,6 +225,7 @@ Partial Class Form1
         '
         'maininc_chi_edu_fs_age_label1
         '
+        Me.maininc_chi_edu_fs_age_label1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_1BindingSource, "age", True))
         Me.maininc_chi_edu_fs_age_label1.AutoSize = True
         Me.maininc_chi_edu_fs_age_label1.Location = New System.Drawing.Point(183, 8)
         Me.maininc_chi_edu_fs_age_label1.Name = "maininc_chi_edu_fs_age_label1"
@@ -717,6 +718,7 @@ Partial Class Form1
         '
         'maininc_chi_edu_fs_age_label2
         '
+        Me.maininc_chi_edu_fs_age_label2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_2BindingSource, "age", True))
         Me.maininc_chi_edu_fs_age_label2.AutoSize = True
         Me.maininc_chi_edu_fs_age_label2.Location = New System.Drawing.Point(183, 8)
         Me.maininc_chi_edu_fs_age_label2.Name = "maininc_chi_edu_fs_age_label2"
@@ -1209,6 +1211,7 @@ Partial Class Form1
         '
         'maininc_chi_edu_fs_age_label3
         '
+        Me.maininc_chi_edu_fs_age_label3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_3BindingSource, "age", True))
         Me.maininc_chi_edu_fs_age_label3.AutoSize = True
         Me.maininc_chi_edu_fs_age_label3.Location = New System.Drawing.Point(183, 8)
         Me.maininc_chi_edu_fs_age_label3.Name = "maininc_chi_edu_fs_age_label3"
@@ -1701,6 +1704,7 @@ Partial Class Form1
         '
         'maininc_chi_edu_fs_age_label4
         '
+        Me.maininc_chi_edu_fs_age_label4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_4BindingSource, "age", True))
         Me.maininc_chi_edu_fs_age_label4.AutoSize = True
         Me.maininc_chi_edu_fs_age_label4.Location = New System.Drawing.Point(183, 8)
         Me.maininc_chi_edu_fs_age_label4.Name = "maininc_chi_edu_fs_age_label4"
@@ -2193,6 +2197,7 @@ Partial Class Form1
         '
         'maininc_chi_edu_fs_age_label5
         '
+        Me.maininc_chi_edu_fs_age_label5.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_5BindingSource, "age", True))
         Me.maininc_chi_edu_fs_age_label5.AutoSize = True
         Me.maininc_chi_edu_fs_age_label5.Location = New System.Drawing.Point(183, 8)
         Me.maininc_chi_edu_fs_age_label5.Name = "maininc_chi_edu_fs_age_label5"
@@ -2685,6 +2690,7 @@ Partial Class Form1
         '
         'maininc_chi_edu_fs_age_label6
         '
+        Me.maininc_chi_edu_fs_age_label6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_6BindingSource, "age", True))
         Me.maininc_chi_edu_fs_age_label6.AutoSize = True
         Me.maininc_chi_edu_fs_age_label6.Location = New System.Drawing.Point(183, 8)
         Me.maininc_chi_edu_fs_age_label6.Name = "maininc_chi_edu_fs_age_label6"
@@ -3177,6 +3183,7 @@ Partial Class Form1
         '
         'maininc_chi_edu_fs_age_label7
         '
+        Me.maininc_chi_edu_fs_age_label7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_7BindingSource, "age", True))
         Me.maininc_chi_edu_fs_age_label7.AutoSize = True
         Me.maininc_chi_edu_fs_age_label7.Location = New System.Drawing.Point(183, 8)
         Me.maininc_chi_edu_fs_age_label7.Name = "maininc_chi_edu_fs_age_label7"
@@ -3669,6 +3676,7 @@ Partial Class Form1
         '
         'maininc_chi_edu_fs_age_label8
         '
+        Me.maininc_chi_edu_fs_age_label8.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl3_8BindingSource, "age", True))
         Me.maininc_chi_edu_fs_age_label8.AutoSize = True
         Me.maininc_chi_edu_fs_age_label8.Location = New System.Drawing.Point(183, 8)
         Me.maininc_chi_edu_fs_age_label8.Name = "maininc_chi_edu_fs_age_label8"
@@ -5407,6 +5415,7 @@ Partial Class Form1
         '
         'subinc_chi_edu_fs_age_label1
         '
+        Me.subinc_chi_edu_fs_age_label1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_1BindingSource, "age", True))
         Me.subinc_chi_edu_fs_age_label1.AutoSize = True
         Me.subinc_chi_edu_fs_age_label1.Location = New System.Drawing.Point(183, 8)
         Me.subinc_chi_edu_fs_age_label1.Name = "subinc_chi_edu_fs_age_label1"
@@ -5899,6 +5908,7 @@ Partial Class Form1
         '
         'subinc_chi_edu_fs_age_label2
         '
+        Me.subinc_chi_edu_fs_age_label2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_2BindingSource, "age", True))
         Me.subinc_chi_edu_fs_age_label2.AutoSize = True
         Me.subinc_chi_edu_fs_age_label2.Location = New System.Drawing.Point(183, 8)
         Me.subinc_chi_edu_fs_age_label2.Name = "subinc_chi_edu_fs_age_label2"
@@ -6391,6 +6401,7 @@ Partial Class Form1
         '
         'subinc_chi_edu_fs_age_label3
         '
+        Me.subinc_chi_edu_fs_age_label3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_3BindingSource, "age", True))
         Me.subinc_chi_edu_fs_age_label3.AutoSize = True
         Me.subinc_chi_edu_fs_age_label3.Location = New System.Drawing.Point(183, 8)
         Me.subinc_chi_edu_fs_age_label3.Name = "subinc_chi_edu_fs_age_label3"
@@ -6883,6 +6894,7 @@ Partial Class Form1
         '
         'subinc_chi_edu_fs_age_label4
         '
+        Me.subinc_chi_edu_fs_age_label4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_4BindingSource, "age", True))
         Me.subinc_chi_edu_fs_age_label4.AutoSize = True
         Me.subinc_chi_edu_fs_age_label4.Location = New System.Drawing.Point(183, 8)
         Me.subinc_chi_edu_fs_age_label4.Name = "subinc_chi_edu_fs_age_label4"
@@ -7375,6 +7387,7 @@ Partial Class Form1
         '
         'subinc_chi_edu_fs_age_label5
         '
+        Me.subinc_chi_edu_fs_age_label5.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_5BindingSource, "age", True))
         Me.subinc_chi_edu_fs_age_label5.AutoSize = True
         Me.subinc_chi_edu_fs_age_label5.Location = New System.Drawing.Point(183, 8)
         Me.subinc_chi_edu_fs_age_label5.Name = "subinc_chi_edu_fs_age_label5"
@@ -7867,6 +7880,7 @@ Partial Class Form1
         '
         'subinc_chi_edu_fs_age_label6
         '
+        Me.subinc_chi_edu_fs_age_label6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_6BindingSource, "age", True))
         Me.subinc_chi_edu_fs_age_label6.AutoSize = True
         Me.subinc_chi_edu_fs_age_label6.Location = New System.Drawing.Point(183, 8)
         Me.subinc_chi_edu_fs_age_label6.Name = "subinc_chi_edu_fs_age_label6"
@@ -8359,6 +8373,7 @@ Partial Class Form1
         '
         'subinc_chi_edu_fs_age_label7
         '
+        Me.subinc_chi_edu_fs_age_label7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_7BindingSource, "age", True))
         Me.subinc_chi_edu_fs_age_label7.AutoSize = True
         Me.subinc_chi_edu_fs_age_label7.Location = New System.Drawing.Point(183, 8)
         Me.subinc_chi_edu_fs_age_label7.Name = "subinc_chi_edu_fs_age_label7"
@@ -8851,6 +8866,7 @@ Partial Class Form1
         '
         'subinc_chi_edu_fs_age_label8
         '
+        Me.subinc_chi_edu_fs_age_label8.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Eme_chi_edu_tbl4_8BindingSource, "age", True))
         Me.subinc_chi_edu_fs_age_label8.AutoSize = True
         Me.subinc_chi_edu_fs_age_label8.Location = New System.Drawing.Point(183, 8)
         Me.subinc_chi_edu_fs_age_label8.Name = "subinc_chi_edu_fs_age_label8"

@@ -118,6 +118,7 @@ Public Class Form1JobsBTests
         Assert.True(f.chi_edu1.Visible)
         Assert.True(f.chi_edu2.Visible)
         Assert.False(f.chi_edu3.Visible)
+        Assert.Equal("4", f.chi_edu_fs_age_label2.Text)
         Choose(f.chi_edu_ele_school_mno1, "私立", f.chi_edu_mid_school_mno1)
         Choose(f.chi_edu_college_mno2, "私立", f.chi_edu_study_mno2)
         Choose(f.chi_edu_study_mno2, "理系", f.chi_edu_area_mno2)
