@@ -980,6 +980,7 @@ Partial Public Class Form1
     Private Sub house_datalist_DefaultValuesNeeded(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles house_datalist.DefaultValuesNeeded
         e.Row.Cells("house_family_no_colum").Value = plan_sel_family_no.Text
         e.Row.Cells("house_fami_pat_no_colum").Value = sel_fami_pat_no.Text
+        e.Row.Cells("HousenoDataGridViewTextBoxColumn").Value = e.Row.Index + 1
     End Sub
 
     Private Sub house_datalist_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles house_datalist.CellEndEdit
