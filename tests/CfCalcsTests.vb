@@ -98,6 +98,67 @@ Public Class CfCalcsTests
 
     End Sub
 
+    '利用者と同じく、セルに入って文字を入れ、隣のセルへ移る
+    Private Sub TypeCell(ByVal g As DataGridView, ByVal col As Integer, ByVal row As Integer, ByVal text As String)
+        g.Focus()
+        g.CurrentCell = g(col, row)
+        Application.DoEvents()
+        g.BeginEdit(True)
+        g.EditingControl.Text = text
+        g.CurrentCell = g(If(col = 0, 1, col - 1), g.CurrentCell.RowIndex)
+        Application.DoEvents()
+    End Sub
+
+    <Fact>
+    Public Sub Calc_takes_the_child_and_the_house_entered_in_Form1()
+        FreshDb()
+        AutoCloseMessages()
+        Exec("INSERT INTO child_edu_tbl (family_no, fami_pat_no, child_edu_no, child_edu_fs_no, ele1_val) VALUES (1, 1, 1, '山田 花子', 30)")
+        Dim f1 As Form1 = DefaultForm("Form1")
+        f1.plan_sel_family_no.Text = "1"
+        f1.sel_fami_pat_no.Text = "1"
+        f1.Show()
+        Application.DoEvents()
+        Try
+            '家族構成に子を入れる（年齢は入れない：自動計算）
+            Dim fam = f1.profile_family_datalist
+            TypeCell(fam, 0, fam.NewRowIndex, "山田 花子")
+            TypeCell(fam, 1, 1, "子供１")
+            TypeCell(fam, 2, 1, "2018/06/01")
+            fam.CurrentCell = fam(0, 0)
+            Application.DoEvents()
+            '住宅：3年後に 3000万円（頭金 500万円）を 35年・1% の元利均等で買う。行の保存で家族構成も保存される
+            f1.main_program_tabcontrol.SelectedTab = f1.future_lifeeve_tab
+            Application.DoEvents()
+            Dim house = f1.house_datalist
+            TypeCell(house, 5, house.NewRowIndex, "3")
+            TypeCell(house, 9, 0, "3000")
+            TypeCell(house, 10, 0, "500")
+            TypeCell(house, 11, 0, "元利均等")
+            TypeCell(house, 12, 0, "35")
+            TypeCell(house, 13, 0, "1")
+
+            Reflect(Sub(f23)
+                        f23.house_sub_chk.Checked = True
+                        f23.child_edu_sub_chk.Checked = True
+                        f23.answer_yes_btn.PerformClick()
+                    End Sub)
+        Finally
+            f1.Dispose()
+        End Try
+
+        '住宅ローン：2027～2061 年に 2500万円の元利均等返済、頭金は 2027 年
+        Dim loan = New houseyear_tblTableAdapter().GetData(1, 1).Where(Function(r) r.loan_val > 0).OrderBy(Function(r) r.year).ToList()
+        Assert.Equal(35, loan.Count)
+        Assert.Equal(2027, loan(0).year)
+        Assert.Equal(2500 * 0.01 / (1 - 1.01 ^ -35), CDbl(loan(0).loan_val), 6)
+        Assert.Equal(500, loan(0).down_payment)
+        '教育：基準日に5歳の子の小学1年は 2025 年
+        Dim edu = New child_eduyear_tblTableAdapter().GetData(1, 1).ToList()
+        Assert.Equal({2025}, edu.Select(Function(r) r.year).ToArray())
+        Assert.Equal(30D, edu(0).values)
+    End Sub
+
     <Fact>
     Public Sub Reset_clears_all_but_the_living_plan()
         FreshDb()
