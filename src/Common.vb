@@ -297,7 +297,7 @@ Public Class Common
 #End Region
 
 #Region "コンボボックスの項目読込"
-    '登録済みの値を Form1 の一覧のコンボボックス列（列の DataPropertyName が col）に追加する
+    'マスタの名前と登録済みの値を Form1 の一覧のコンボボックス列（列の DataPropertyName が col）に追加する
     Private Sub AddItems(ByVal dgv As DataGridView, ByVal col As String, ByVal sql As String,
                          ByVal family_no As Integer, ByVal pat_no As Integer, Optional ByVal eme_no As Integer = 0)
         Dim cb As DataGridViewComboBoxColumn = dgv.Columns.OfType(Of DataGridViewComboBoxColumn)().
@@ -322,6 +322,11 @@ Public Class Common
         Return "SELECT DISTINCT [" & col & "] FROM [" & tbl & "] WHERE family_no = @family_no AND fami_pat_no = @fami_pat_no"
     End Function
 
+    'マスタの名前（登録済みの値と合わせて選べるようにする）
+    Private Function MstSql(ByVal col As String, ByVal mst As String) As String
+        Return "SELECT [" & col & "] FROM [" & mst & "] UNION "
+    End Function
+
     Private Function EmeSql(ByVal col As String, ByVal tbl As String) As String
         Return PatSql(col, tbl) & " AND emergency_pat_no = @emergency_pat_no"
     End Function
@@ -341,35 +346,35 @@ Public Class Common
     End Function
 
     Public Sub loan_AddItems(ByVal family_no As Integer, ByVal pat_no As Integer)
-        AddItems(Form1.loan_datalist, "loan_mno", PatSql("loan_mno", "loan_tbl"), family_no, pat_no)
+        AddItems(Form1.loan_datalist, "loan_mno", MstSql("loan_name", "loan_mst") & PatSql("loan_mno", "loan_tbl"), family_no, pat_no)
     End Sub
 
     Public Sub life_ins_AddItems(ByVal family_no As Integer, ByVal pat_no As Integer)
-        AddItems(Form1.life_ins_datalist, "li_company_mno", PatSql("li_company_mno", "life_ins_tbl"), family_no, pat_no)
+        AddItems(Form1.life_ins_datalist, "li_company_mno", MstSql("li_company_name", "li_company_mst") & PatSql("li_company_mno", "life_ins_tbl"), family_no, pat_no)
     End Sub
 
     Public Sub damage_ins_AddItems(ByVal family_no As Integer, ByVal pat_no As Integer)
-        AddItems(Form1.damage_ins_datalist, "da_company_mno", PatSql("da_company_mno", "damage_ins_tbl"), family_no, pat_no)
+        AddItems(Form1.damage_ins_datalist, "da_company_mno", MstSql("da_company_name", "da_company_mst") & PatSql("da_company_mno", "damage_ins_tbl"), family_no, pat_no)
     End Sub
 
     Public Sub ano_income_AddItems(ByVal family_no As Integer, ByVal pat_no As Integer)
-        AddItems(Form1.ano_income_datalist, "ano_imcome_name", PatSql("ano_imcome_name", "ano_imcome_tbl"), family_no, pat_no)
+        AddItems(Form1.ano_income_datalist, "ano_imcome_name", MstSql("ano_income", "ano_income_mst") & PatSql("ano_imcome_name", "ano_imcome_tbl"), family_no, pat_no)
     End Sub
 
     Public Sub eme_loan_AddItems(ByVal family_no As Integer, ByVal pat_no As Integer)
-        AddItems(Form1.eme_loan_datalist, "loan_mno", PatSql("loan_mno", "eme_loan_tbl"), family_no, pat_no)
+        AddItems(Form1.eme_loan_datalist, "loan_mno", MstSql("loan_name", "loan_mst") & PatSql("loan_mno", "eme_loan_tbl"), family_no, pat_no)
     End Sub
 
     Public Sub eme_life_ins_AddItems(ByVal family_no As Integer, ByVal pat_no As Integer)
-        AddItems(Form1.eme_life_ins_datalist, "li_company_mno", PatSql("li_company_mno", "eme_life_ins_tbl"), family_no, pat_no)
+        AddItems(Form1.eme_life_ins_datalist, "li_company_mno", MstSql("li_company_name", "li_company_mst") & PatSql("li_company_mno", "eme_life_ins_tbl"), family_no, pat_no)
     End Sub
 
     Public Sub eme_damage_ins_AddItems(ByVal family_no As Integer, ByVal pat_no As Integer)
-        AddItems(Form1.eme_damage_ins_datalist, "da_company_mno", PatSql("da_company_mno", "eme_damage_ins_tbl"), family_no, pat_no)
+        AddItems(Form1.eme_damage_ins_datalist, "da_company_mno", MstSql("da_company_name", "da_company_mst") & PatSql("da_company_mno", "eme_damage_ins_tbl"), family_no, pat_no)
     End Sub
 
     Public Sub eme_ano_income_AddItems(ByVal family_no As Integer, ByVal pat_no As Integer)
-        AddItems(Form1.eme_ano_income_datalist, "ano_imcome_mno", PatSql("ano_imcome_mno", "eme_ano_income_tbl"), family_no, pat_no)
+        AddItems(Form1.eme_ano_income_datalist, "ano_imcome_mno", MstSql("ano_income", "ano_income_mst") & PatSql("ano_imcome_mno", "eme_ano_income_tbl"), family_no, pat_no)
     End Sub
 
     '住宅の不動産欄：保有不動産の名前と登録済みの値
@@ -379,11 +384,11 @@ Public Class Common
     End Sub
 
     Public Sub durable_goods_AddItems(ByVal family_no As Integer, ByVal pat_no As Integer)
-        AddItems(Form1.durable_goods_datalist, "durable_goods_name", PatSql("durable_goods_name", "durable_goods_tbl"), family_no, pat_no)
+        AddItems(Form1.durable_goods_datalist, "durable_goods_name", MstSql("durable_goods_name", "durable_goods_mst") & PatSql("durable_goods_name", "durable_goods_tbl"), family_no, pat_no)
     End Sub
 
     Public Sub leisure_AddItems(ByVal family_no As Integer, ByVal pat_no As Integer)
-        AddItems(Form1.leisure_datalist, "leisure_name", PatSql("leisure_name", "leisure_tbl"), family_no, pat_no)
+        AddItems(Form1.leisure_datalist, "leisure_name", MstSql("leisure_name", "leisure_mst") & PatSql("leisure_name", "leisure_tbl"), family_no, pat_no)
     End Sub
 
     Public Sub eme_real_estate_AddItems(ByVal family_no As Integer, ByVal pat_no As Integer, ByVal eme_no As Integer)
@@ -392,11 +397,11 @@ Public Class Common
     End Sub
 
     Public Sub eme_durable_goods_AddItems(ByVal family_no As Integer, ByVal pat_no As Integer, ByVal eme_no As Integer)
-        AddItems(EmeGrids(eme_no)(1), "durable_goods_name", EmeSql("durable_goods_name", "eme_dura_goods_tbl"), family_no, pat_no, eme_no)
+        AddItems(EmeGrids(eme_no)(1), "durable_goods_name", MstSql("durable_goods_name", "durable_goods_mst") & EmeSql("durable_goods_name", "eme_dura_goods_tbl"), family_no, pat_no, eme_no)
     End Sub
 
     Public Sub eme_leisure_AddItems(ByVal family_no As Integer, ByVal pat_no As Integer, ByVal eme_no As Integer)
-        AddItems(EmeGrids(eme_no)(2), "leisure_name", EmeSql("leisure_name", "eme_leisure_tbl"), family_no, pat_no, eme_no)
+        AddItems(EmeGrids(eme_no)(2), "leisure_name", MstSql("leisure_name", "leisure_mst") & EmeSql("leisure_name", "eme_leisure_tbl"), family_no, pat_no, eme_no)
     End Sub
 #End Region
 

@@ -171,6 +171,8 @@ Public Class Form1JobsATests
     Public Sub J14_asset_real_estate_loan_and_insurance_grids_save()
         Dim f = OpenForm1()
         SelectTab(f, f.financial_assets_tab)
+        'ローン種類はマスタから選べる
+        Assert.Contains("自動車ローン", f.loan_mno_colum.Items.Cast(Of String)())
 
         AssertNewRowSaved(f.financal_asset_datalist, 1, "定期預金", "fin_asset_tbl", "product_name")
         AssertNewRowSaved(f.real_estate_datalist, 0, "自宅", "real_estate_tbl", "real_estate_name")
