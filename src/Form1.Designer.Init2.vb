@@ -1671,7 +1671,7 @@ Partial Class Form1
         Me.pay_text.Name = "pay_text"
         Me.pay_text.Size = New System.Drawing.Size(266, 12)
         Me.pay_text.TabIndex = 1
-        Me.pay_text.Text = "支出の金額は月額（万円）で入力してください。"
+        Me.pay_text.Text = "支出の金額は「万円」で入力してください。"
         '
         'payment_datalist
         '
