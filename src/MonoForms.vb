@@ -106,9 +106,13 @@ Module MonoForms
                                     Dim y As Integer = If(cell Is Nothing OrElse cell.RowIndex = grid.NewRowIndex, -1, cell.RowIndex)
                                     Dim add As Boolean = grid.AllowUserToAddRows
                                     grid.AllowUserToAddRows = False
-                                    endEdit(sender, e)
-                                    newRowEditing?.SetValue(grid, False)
-                                    grid.AllowUserToAddRows = add
+                                    Try
+                                        endEdit(sender, e)
+                                    Finally
+                                        'フォームの CellEndEdit が例外で抜けても、追加用の行は戻す
+                                        newRowEditing?.SetValue(grid, False)
+                                        grid.AllowUserToAddRows = add
+                                    End Try
                                     If x >= 0 AndAlso y >= 0 AndAlso y < grid.RowCount AndAlso y <> grid.NewRowIndex Then grid.CurrentCell = grid(x, y)
                                 End Sub
                             If form.IsHandleCreated Then form.BeginInvoke(afterEdit) Else afterEdit()

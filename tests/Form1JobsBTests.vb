@@ -316,4 +316,18 @@ Public Class Form1JobsBTests
         Assert.Equal(0, CInt(Scalar("SELECT education_all FROM emergency_pat_tbl WHERE family_no = 1 AND fami_pat_no = 1 AND emergency_pat_no = 1")))
     End Sub
 
+    <Fact>
+    Public Sub J24_scenario_house_row_left_without_its_total_keeps_the_add_row()
+        Dim f = OpenForm1()
+        SelectTab(f, f.subeme_future_lifeeve_tab)
+        Dim g As DataGridView = f.subeme_house_datalist
+        '総額（all_val）を入れる前に予定年を入れる（合計の計算は総額の空の行で抜ける）
+        TypeCell(g, "sche_year", g.NewRowIndex, "5")
+        Assert.True(g.AllowUserToAddRows)
+        '二件目の住宅を入れられる
+        TypeCell(g, "sche_year", g.NewRowIndex, "8")
+        Assert.Equal(2, CInt(Scalar("SELECT COUNT(*) FROM eme_house_tbl WHERE family_no = 1 AND fami_pat_no = 1 AND emergency_pat_no = 2")))
+        Assert.Equal(8, CInt(Scalar("SELECT sche_year FROM eme_house_tbl WHERE family_no = 1 AND fami_pat_no = 1 AND emergency_pat_no = 2 AND house_no = 2")))
+    End Sub
+
 End Class
