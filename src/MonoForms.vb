@@ -4,7 +4,8 @@
 '''   行を表示しない。空になった一覧に最初の行が入るまでは追加用の行を隠す。
 ''' ・DataGridView の追加用の行に入っても DefaultValuesNeeded が起きず、行を二つ足して先の空の行を確定してしまう。また
 '''   CellEndEdit の後も編集を終える処理が続くので、CellEndEdit で一覧を読み直すと落ちる。新しい行を確定するともう一度
-'''   行を足して空の行を残し、読み直した一覧の最後の行を表示しない。
+'''   行を足して空の行を残し、読み直した一覧の最後の行を表示しない。新しい行を Esc で取り消しても、何も入れずに離れても
+'''   残り、その後追加用の行を離れると別の行を取り消して落ちる。
 ''' ・ContainerControl.Validate は何もしないので、.NET と同じく、フォーカスを離れる入力欄の値をデータに書き込む
 '''   Validate を用意する（フォームの Validate から呼ぶ）。
 ''' ・ShowDialog で開いた画面を Visible = False で隠しても ShowDialog が終わらず、呼び出し元が使えないままになる。
@@ -75,6 +76,21 @@ Module MonoForms
                 '選んだ値は保存されず、行の番号も一つずれる）。.NET と同じく、入った行一つを新しい行にして既定値を入れ、
                 'その下に追加用の行を置く
                 Dim newRowColumn As Integer = -1
+                '入った新しい行は、Mono では追加用の行でなくなるので、Esc で取り消しても何も入れずに離れても残る（その後
+                '追加用の行を離れると、Mono は別の行を取り消して落ちる）。.NET と同じく、何も確定しないまま別の行へ移ると取り消す
+                Dim added As DataRowView = Nothing
+                AddHandler grid.CellEnter,
+                    Sub(sender As Object, e As DataGridViewCellEventArgs)
+                        If added Is Nothing OrElse e.RowIndex < 0 OrElse grid.Rows(e.RowIndex).DataBoundItem Is added Then Exit Sub
+                        added.Delete()
+                        added = Nothing
+                        newRowEditing.SetValue(grid, False)
+                    End Sub
+                '値を入れた新しい行は、.NET と同じく離れる時に確定する（Mono は何も打たずに編集を終えても空の文字を入れる）
+                AddHandler grid.CellValueChanged,
+                    Sub(sender As Object, e As DataGridViewCellEventArgs)
+                        If e.RowIndex >= 0 AndAlso grid.Rows(e.RowIndex).DataBoundItem Is added AndAlso Convert.ToString(grid(e.ColumnIndex, e.RowIndex).Value) <> "" Then added = Nothing
+                    End Sub
                 AddHandler grid.CellEnter, Sub(sender As Object, e As DataGridViewCellEventArgs) If newRowColumn < 0 AndAlso e.RowIndex = grid.NewRowIndex Then newRowColumn = e.ColumnIndex
                 AddHandler grid.CellEnter,
                     Sub(sender As Object, e As DataGridViewCellEventArgs)
@@ -91,6 +107,7 @@ Module MonoForms
                                 newRowColumn = -1
                             End Sub))
                         defaultValuesNeeded.Invoke(grid, New Object() {New DataGridViewRowEventArgs(grid.CurrentRow)})
+                        added = TryCast(grid.CurrentRow.DataBoundItem, DataRowView)
                         If grid.NewRowIndex >= 0 AndAlso grid.Rows(grid.NewRowIndex).DataBoundItem IsNot Nothing Then
                             newRowEditing.SetValue(grid, False)
                             prepareEditingRow.Invoke(grid, New Object() {False, False})

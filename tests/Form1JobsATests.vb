@@ -81,6 +81,12 @@ Public Class Form1JobsATests
         GetType(Control).GetMethod("OnValidated", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {EventArgs.Empty})
     End Sub
 
+    '編集中のセルでキーを押す（Esc や Enter は一覧が受け取る）
+    Private Shared Sub PressKey(ByVal g As DataGridView, ByVal key As Keys)
+        GetType(DataGridView).GetMethod("ProcessDialogKey", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(g, New Object() {key})
+        Application.DoEvents()
+    End Sub
+
     'チェックボックスを押す（Checked が変わり Click が起きる）
     Private Shared Sub ClickCheck(ByVal c As CheckBox)
         GetType(CheckBox).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {EventArgs.Empty})
@@ -151,6 +157,27 @@ Public Class Form1JobsATests
         Assert.Equal(41L, Scalar("SELECT age FROM fam_stru_tbl WHERE fam_name = '山田 花子'"))
         f.family_status_list()
         Assert.Equal("山田 花子様(41)", f.name_fam2.Text)
+    End Sub
+
+    <Fact>
+    Public Sub J12_family_name_cancelled_with_escape_leaves_no_row()
+        Dim f = OpenForm1()
+        Dim g = f.profile_family_datalist
+        '追加用の行に名前を打って Esc で取り消し、追加用の行を押し、その上の行を押しても落ちず、空の行も残らない
+        g.Focus()
+        g.CurrentCell = g(0, g.NewRowIndex)
+        Application.DoEvents()
+        g.BeginEdit(True)
+        g.EditingControl.Text = "山田 花子"
+        PressKey(g, Keys.Escape)
+        g.CurrentCell = g(4, g.NewRowIndex)
+        Application.DoEvents()
+        g.CurrentCell = g(4, g.NewRowIndex - 1)
+        Application.DoEvents()
+        g.CurrentCell = g(4, 0)
+        Application.DoEvents()
+        Assert.Equal(2, g.RowCount)
+        Assert.Equal(1, f.MoneyDataSet.fam_stru_tbl.Rows.Count)
     End Sub
 
     <Fact>
