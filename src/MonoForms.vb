@@ -6,6 +6,7 @@
 '''   CellEndEdit の後も編集を終える処理が続くので、CellEndEdit で一覧を読み直すと落ちる。新しい行を確定するともう一度
 '''   行を足して空の行を残し、読み直した一覧の最後の行を表示しない。新しい行を Esc で取り消しても、何も入れずに離れても
 '''   残り、その後追加用の行を離れると別の行を取り消して落ちる。
+'''   追加用の行へ移ると編集を終えた行の変更を取り消し、フォームの CellEndEdit より先に新しい行を作る。
 ''' ・ContainerControl.Validate は何もしないので、.NET と同じく、フォーカスを離れる入力欄の値をデータに書き込む
 '''   Validate を用意する（フォームの Validate から呼ぶ）。
 ''' ・ShowDialog で開いた画面を Visible = False で隠しても ShowDialog が終わらず、呼び出し元が使えないままになる。
@@ -130,6 +131,10 @@ Module MonoForms
                                     Dim y As Integer = If(cell Is Nothing OrElse cell.RowIndex = grid.NewRowIndex, -1, cell.RowIndex)
                                     Dim add As Boolean = grid.AllowUserToAddRows
                                     grid.AllowUserToAddRows = False
+                                    'Enter などで追加用の行へ移ると、Mono はフォームの CellEndEdit より先に新しい行を作るので、フォームの EndEdit
+                                    'がその空の行を確定して保存する。.NET と同じく新しい行を作る前に呼ぶ（作った行は取り消す）
+                                    If added IsNot Nothing AndAlso grid.Rows(e.RowIndex).DataBoundItem IsNot added Then added.Delete()
+                                    added = Nothing
                                     Try
                                         endEdit(sender, e)
                                     Finally
@@ -142,6 +147,13 @@ Module MonoForms
                             If form.IsHandleCreated Then form.BeginInvoke(afterEdit) Else afterEdit()
                         End Sub
                 End If
+                'Enter などで追加用の行へ移ると、Mono は編集を終えた行の変更を取り消すので、.NET の行を離れる時と同じくここで確定する
+                '（フォームの CellEndEdit と一緒に後に回さないよう、ここで足す）
+                AddHandler grid.CellEndEdit,
+                    Sub(sender As Object, e As DataGridViewCellEventArgs)
+                        Dim edited As DataRowView = TryCast(grid.Rows(e.RowIndex).DataBoundItem, DataRowView)
+                        If edited IsNot Nothing AndAlso Not edited.IsNew Then edited.EndEdit()
+                    End Sub
             End If
             If c.DataBindings.Count > 0 Then
                 Dim input As Control = c

@@ -255,6 +255,22 @@ Public Class Form1JobsATests
     End Sub
 
     <Fact>
+    Public Sub J17_enter_in_the_last_child_support_row_saves_no_blank_row()
+        Dim f = OpenForm1()
+        SelectTab(f, f.child_lifeeve_tab)
+        Dim g = f.child_mar_datalist
+        '援助額を入れた最後の行で援助額を直し、Enter で下の追加用の行へ移る
+        Assert.True(TypeCell(g, 3, g.NewRowIndex, "100"))
+        g.CurrentCell = g(3, 0)
+        Application.DoEvents()
+        g.BeginEdit(True)
+        g.EditingControl.Text = "200"
+        PressKey(g, Keys.Enter)
+        Assert.Equal(1L, Scalar("SELECT count(*) FROM child_mar_tbl WHERE family_no = 1 AND fami_pat_no = 1"))
+        Assert.Equal(200L, Scalar("SELECT hope_aid_val FROM child_mar_tbl WHERE family_no = 1 AND fami_pat_no = 1"))
+    End Sub
+
+    <Fact>
     Public Sub J22_future_balance_shows_the_future_totals()
         Exec("UPDATE future_inc_tbl SET future_inc_val = 1000000 WHERE family_no = 1 AND fami_pat_no = 1 AND future_inc_no = 6")
         Exec("UPDATE future_pay_tbl SET future_pay_val = 200000 WHERE family_no = 1 AND fami_pat_no = 1 AND future_pay_no = 3")
