@@ -324,7 +324,7 @@ Public Class Common
 
     'マスタの名前（登録済みの値と合わせて選べるようにする）
     Private Function MstSql(ByVal col As String, ByVal mst As String) As String
-        Return "SELECT [" & col & "] FROM [" & mst & "] UNION "
+        Return "SELECT [" & col & "] FROM [" & mst & "]"
     End Function
 
     Private Function EmeSql(ByVal col As String, ByVal tbl As String) As String
@@ -346,35 +346,35 @@ Public Class Common
     End Function
 
     Public Sub loan_AddItems(ByVal family_no As Integer, ByVal pat_no As Integer)
-        AddItems(Form1.loan_datalist, "loan_mno", MstSql("loan_name", "loan_mst") & PatSql("loan_mno", "loan_tbl"), family_no, pat_no)
+        AddItems(Form1.loan_datalist, "loan_mno", MstSql("loan_name", "loan_mst") & " UNION " & PatSql("loan_mno", "loan_tbl"), family_no, pat_no)
     End Sub
 
     Public Sub life_ins_AddItems(ByVal family_no As Integer, ByVal pat_no As Integer)
-        AddItems(Form1.life_ins_datalist, "li_company_mno", MstSql("li_company_name", "li_company_mst") & PatSql("li_company_mno", "life_ins_tbl"), family_no, pat_no)
+        AddItems(Form1.life_ins_datalist, "li_company_mno", MstSql("li_company_name", "li_company_mst") & " UNION " & PatSql("li_company_mno", "life_ins_tbl"), family_no, pat_no)
     End Sub
 
     Public Sub damage_ins_AddItems(ByVal family_no As Integer, ByVal pat_no As Integer)
-        AddItems(Form1.damage_ins_datalist, "da_company_mno", MstSql("da_company_name", "da_company_mst") & PatSql("da_company_mno", "damage_ins_tbl"), family_no, pat_no)
+        AddItems(Form1.damage_ins_datalist, "da_company_mno", MstSql("da_company_name", "da_company_mst") & " UNION " & PatSql("da_company_mno", "damage_ins_tbl"), family_no, pat_no)
     End Sub
 
     Public Sub ano_income_AddItems(ByVal family_no As Integer, ByVal pat_no As Integer)
-        AddItems(Form1.ano_income_datalist, "ano_imcome_name", MstSql("ano_income", "ano_income_mst") & PatSql("ano_imcome_name", "ano_imcome_tbl"), family_no, pat_no)
+        AddItems(Form1.ano_income_datalist, "ano_imcome_name", MstSql("ano_income", "ano_income_mst") & " UNION " & PatSql("ano_imcome_name", "ano_imcome_tbl"), family_no, pat_no)
     End Sub
 
     Public Sub eme_loan_AddItems(ByVal family_no As Integer, ByVal pat_no As Integer)
-        AddItems(Form1.eme_loan_datalist, "loan_mno", MstSql("loan_name", "loan_mst") & PatSql("loan_mno", "eme_loan_tbl"), family_no, pat_no)
+        AddItems(Form1.eme_loan_datalist, "loan_mno", MstSql("loan_name", "loan_mst") & " UNION " & PatSql("loan_mno", "eme_loan_tbl"), family_no, pat_no)
     End Sub
 
     Public Sub eme_life_ins_AddItems(ByVal family_no As Integer, ByVal pat_no As Integer)
-        AddItems(Form1.eme_life_ins_datalist, "li_company_mno", MstSql("li_company_name", "li_company_mst") & PatSql("li_company_mno", "eme_life_ins_tbl"), family_no, pat_no)
+        AddItems(Form1.eme_life_ins_datalist, "li_company_mno", MstSql("li_company_name", "li_company_mst") & " UNION " & PatSql("li_company_mno", "eme_life_ins_tbl"), family_no, pat_no)
     End Sub
 
     Public Sub eme_damage_ins_AddItems(ByVal family_no As Integer, ByVal pat_no As Integer)
-        AddItems(Form1.eme_damage_ins_datalist, "da_company_mno", MstSql("da_company_name", "da_company_mst") & PatSql("da_company_mno", "eme_damage_ins_tbl"), family_no, pat_no)
+        AddItems(Form1.eme_damage_ins_datalist, "da_company_mno", MstSql("da_company_name", "da_company_mst") & " UNION " & PatSql("da_company_mno", "eme_damage_ins_tbl"), family_no, pat_no)
     End Sub
 
     Public Sub eme_ano_income_AddItems(ByVal family_no As Integer, ByVal pat_no As Integer)
-        AddItems(Form1.eme_ano_income_datalist, "ano_imcome_mno", MstSql("ano_income", "ano_income_mst") & PatSql("ano_imcome_mno", "eme_ano_income_tbl"), family_no, pat_no)
+        AddItems(Form1.eme_ano_income_datalist, "ano_imcome_mno", MstSql("ano_income", "ano_income_mst") & " UNION " & PatSql("ano_imcome_mno", "eme_ano_income_tbl"), family_no, pat_no)
     End Sub
 
     '住宅の不動産欄：保有不動産の名前と登録済みの値
@@ -384,11 +384,11 @@ Public Class Common
     End Sub
 
     Public Sub durable_goods_AddItems(ByVal family_no As Integer, ByVal pat_no As Integer)
-        AddItems(Form1.durable_goods_datalist, "durable_goods_name", MstSql("durable_goods_name", "durable_goods_mst") & PatSql("durable_goods_name", "durable_goods_tbl"), family_no, pat_no)
+        AddItems(Form1.durable_goods_datalist, "durable_goods_name", MstSql("durable_goods_name", "durable_goods_mst") & " UNION " & PatSql("durable_goods_name", "durable_goods_tbl"), family_no, pat_no)
     End Sub
 
     Public Sub leisure_AddItems(ByVal family_no As Integer, ByVal pat_no As Integer)
-        AddItems(Form1.leisure_datalist, "leisure_name", MstSql("leisure_name", "leisure_mst") & PatSql("leisure_name", "leisure_tbl"), family_no, pat_no)
+        AddItems(Form1.leisure_datalist, "leisure_name", MstSql("leisure_name", "leisure_mst") & " UNION " & PatSql("leisure_name", "leisure_tbl"), family_no, pat_no)
     End Sub
 
     Public Sub eme_real_estate_AddItems(ByVal family_no As Integer, ByVal pat_no As Integer, ByVal eme_no As Integer)
@@ -397,11 +397,11 @@ Public Class Common
     End Sub
 
     Public Sub eme_durable_goods_AddItems(ByVal family_no As Integer, ByVal pat_no As Integer, ByVal eme_no As Integer)
-        AddItems(EmeGrids(eme_no)(1), "durable_goods_name", MstSql("durable_goods_name", "durable_goods_mst") & EmeSql("durable_goods_name", "eme_dura_goods_tbl"), family_no, pat_no, eme_no)
+        AddItems(EmeGrids(eme_no)(1), "durable_goods_name", MstSql("durable_goods_name", "durable_goods_mst") & " UNION " & EmeSql("durable_goods_name", "eme_dura_goods_tbl"), family_no, pat_no, eme_no)
     End Sub
 
     Public Sub eme_leisure_AddItems(ByVal family_no As Integer, ByVal pat_no As Integer, ByVal eme_no As Integer)
-        AddItems(EmeGrids(eme_no)(2), "leisure_name", MstSql("leisure_name", "leisure_mst") & EmeSql("leisure_name", "eme_leisure_tbl"), family_no, pat_no, eme_no)
+        AddItems(EmeGrids(eme_no)(2), "leisure_name", MstSql("leisure_name", "leisure_mst") & " UNION " & EmeSql("leisure_name", "eme_leisure_tbl"), family_no, pat_no, eme_no)
     End Sub
 #End Region
 

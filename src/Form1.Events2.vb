@@ -320,20 +320,7 @@ Partial Public Class Form1
         Dim year As Double   '基準年からの納付額
         Dim all_pat_m As Double '基準年の納付額
         If dgv.Columns(e.ColumnIndex).Name = "life_ins_annual_premium_colum" Or dgv.Columns(e.ColumnIndex).Name = "life_ins_pay_period_colum" Or dgv.Columns(e.ColumnIndex).Name = "life_ins_cont_year_colum" Then
-            Dim base_year() As String = Split(Fam_pat_tblTableAdapter.GetDataBy1(CInt(plan_sel_family_no.Text), CInt(sel_fami_pat_no.Text))(0).base_date, "/")
-            Dim ins_dt As MoneyDataSet.life_ins_tblDataTable = Me.MoneyDataSet.life_ins_tbl
-            For i As Integer = 0 To ins_dt.Rows.Count - 1
-                If ins_dt(i).Iscont_yearNull = False And ins_dt(i).Ispayment_periodNull = False And ins_dt(i).Isannual_premiumNull = False Then
-                    For yy As Double = ins_dt(i).cont_year To ins_dt(i).cont_year + ins_dt(i).payment_period - 1
-                        If yy >= CDbl(base_year(0)) Then
-                            year += Convert.ToDouble(ins_dt(i).annual_premium)
-                            If yy = CDbl(base_year(0)) Then
-                                all_pat_m += Convert.ToDouble(ins_dt(i).annual_premium)
-                            End If
-                        End If
-                    Next
-                End If
-            Next
+            ins_premium_sum(Me.MoneyDataSet.life_ins_tbl, year, all_pat_m)
             life_ins_allyear.Text = Math.Round(year, 0, MidpointRounding.AwayFromZero)
             life_ins_yearall.Text = all_pat_m
             Me.Fam_pat_tbl_f1TableAdapter.life_ins_all_up(Math.Round(year, 0, MidpointRounding.AwayFromZero), all_pat_m, CInt(plan_sel_family_no.Text), CInt(sel_fami_pat_no.Text))
@@ -344,6 +331,23 @@ Partial Public Class Form1
     End Sub
 
 #End Region
+
+    '保険の一覧の行から、基準年から払込終了までの保険料の合計（year）と基準年の保険料（all_pat_m）を足す
+    Private Sub ins_premium_sum(ByVal ins_dt As DataTable, ByRef year As Double, ByRef all_pat_m As Double)
+        Dim base_year() As String = Split(Fam_pat_tblTableAdapter.GetDataBy1(CInt(plan_sel_family_no.Text), CInt(sel_fami_pat_no.Text))(0).base_date, "/")
+        For Each r As DataRow In ins_dt.Rows
+            If Not IsDBNull(r("cont_year")) And Not IsDBNull(r("payment_period")) And Not IsDBNull(r("annual_premium")) Then
+                For yy As Double = r("cont_year") To r("cont_year") + r("payment_period") - 1
+                    If yy >= CDbl(base_year(0)) Then
+                        year += Convert.ToDouble(r("annual_premium"))
+                        If yy = CDbl(base_year(0)) Then
+                            all_pat_m += Convert.ToDouble(r("annual_premium"))
+                        End If
+                    End If
+                Next
+            End If
+        Next
+    End Sub
 
 #Region "damage_ins_datalist"
     Private Sub damage_ins_datalist_CellBeginEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellCancelEventArgs) Handles damage_ins_datalist.CellBeginEdit
@@ -429,20 +433,7 @@ Partial Public Class Form1
         Dim year As Double   '基準年からの納付額
         Dim all_pat_m As Double '基準年の納付額
         If dgv.Columns(e.ColumnIndex).Name = "damage_ins_annual_premium_colum" Or dgv.Columns(e.ColumnIndex).Name = "damage_ins_pay_period_colum" Or dgv.Columns(e.ColumnIndex).Name = "damage_ins_cont_year_colum" Then
-            Dim base_year() As String = Split(Fam_pat_tblTableAdapter.GetDataBy1(CInt(plan_sel_family_no.Text), CInt(sel_fami_pat_no.Text))(0).base_date, "/")
-            Dim ins_dt As MoneyDataSet.damage_ins_tblDataTable = Me.MoneyDataSet.damage_ins_tbl
-            For i As Integer = 0 To ins_dt.Rows.Count - 1
-                If ins_dt(i).Iscont_yearNull = False And ins_dt(i).Ispayment_periodNull = False And ins_dt(i).Isannual_premiumNull = False Then
-                    For yy As Double = ins_dt(i).cont_year To ins_dt(i).cont_year + ins_dt(i).payment_period - 1
-                        If yy >= CDbl(base_year(0)) Then
-                            year += Convert.ToDouble(ins_dt(i).annual_premium)
-                            If yy = CDbl(base_year(0)) Then
-                                all_pat_m += Convert.ToDouble(ins_dt(i).annual_premium)
-                            End If
-                        End If
-                    Next
-                End If
-            Next
+            ins_premium_sum(Me.MoneyDataSet.damage_ins_tbl, year, all_pat_m)
             damage_ins_allyear.Text = Math.Round(year, 0, MidpointRounding.AwayFromZero)
             damage_ins_yearall.Text = all_pat_m
             Me.Fam_pat_tbl_f1TableAdapter.damage_ins_up(Math.Round(year, 0, MidpointRounding.AwayFromZero), all_pat_m, CInt(plan_sel_family_no.Text), CInt(sel_fami_pat_no.Text))

@@ -98,17 +98,6 @@ Public Class CfCalcsTests
 
     End Sub
 
-    '利用者と同じく、セルに入って文字を入れ、隣のセルへ移る
-    Private Sub TypeCell(ByVal g As DataGridView, ByVal col As Integer, ByVal row As Integer, ByVal text As String)
-        g.Focus()
-        g.CurrentCell = g(col, row)
-        Application.DoEvents()
-        g.BeginEdit(True)
-        g.EditingControl.Text = text
-        g.CurrentCell = g(If(col = 0, 1, col - 1), g.CurrentCell.RowIndex)
-        Application.DoEvents()
-    End Sub
-
     <Fact>
     Public Sub Calc_takes_the_child_and_the_house_entered_in_Form1()
         FreshDb()

@@ -53,19 +53,6 @@ Public Class Form1JobsATests
         Application.DoEvents()
     End Sub
 
-    '利用者と同じく、セルに入って文字を入れ、隣のセルへ移る（移れたら True）
-    Private Shared Function TypeCell(ByVal g As DataGridView, ByVal col As Integer, ByVal row As Integer, ByVal text As String) As Boolean
-        g.Focus()
-        g.CurrentCell = g(col, row)
-        Application.DoEvents()
-        row = g.CurrentCell.RowIndex
-        g.BeginEdit(True)
-        g.EditingControl.Text = text
-        g.CurrentCell = g(If(col = 0, 1, col - 1), row)
-        Application.DoEvents()
-        Return g.CurrentCell.ColumnIndex <> col
-    End Function
-
     '新しい行に入力して、表の行として保存されたか
     Private Shared Sub AssertNewRowSaved(ByVal g As DataGridView, ByVal col As Integer, ByVal text As String, ByVal table As String, ByVal column As String)
         Assert.True(TypeCell(g, col, g.NewRowIndex, text), g.Name)

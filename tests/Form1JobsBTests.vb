@@ -58,20 +58,6 @@ Public Class Form1JobsBTests
         Exec("INSERT INTO fam_stru_tbl (family_no, fami_pat_no, fam_stru_no, fam_name, relation_mno, fam_birthday, sex_mno, age) VALUES (1, 1, " & no & ", '" & name & "', '" & relation & "', '" & birthday & "', '男', " & age & ")")
     End Sub
 
-    'セルを選んで入力し、隣のセルへ移る（利用者と同じく、追加用の行に入ってから値を入れる）
-    Private Shared Sub TypeCell(ByVal g As DataGridView, ByVal prop As String, ByVal row As Integer, ByVal text As String)
-        Dim col As Integer = g.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.DataPropertyName = prop).Index
-        g.Focus()
-        g.CurrentCell = g(col, row)
-        Application.DoEvents()
-        If g.CurrentCell.ColumnIndex <> col Then g.CurrentCell = g(col, g.CurrentCell.RowIndex)
-        g.BeginEdit(True)
-        g.EditingControl.Text = text
-        Dim other As DataGridViewColumn = g.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.Visible AndAlso c.Index <> col)
-        g.CurrentCell = g(other.Index, g.CurrentCell.RowIndex)
-        Application.DoEvents()
-    End Sub
-
     '一覧のセルをマウスで押す（利用者と同じく、押した所のセルに入る）
     Private Shared Sub ClickCell(ByVal g As DataGridView, ByVal col As Integer, ByVal row As Integer)
         Dim r = g.GetCellDisplayRectangle(col, row, False)

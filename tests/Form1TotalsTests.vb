@@ -51,20 +51,6 @@ Public Class Form1TotalsTests
         Return f
     End Function
 
-    'セルを選んで入力し、隣のセルへ移る（利用者と同じく、追加用の行に入ってから値を入れる）
-    Private Shared Sub TypeCell(ByVal g As DataGridView, ByVal prop As String, ByVal row As Integer, ByVal text As String)
-        Dim col As Integer = g.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.DataPropertyName = prop).Index
-        g.Focus()
-        g.CurrentCell = g(col, row)
-        Application.DoEvents()
-        If g.CurrentCell.ColumnIndex <> col Then g.CurrentCell = g(col, g.CurrentCell.RowIndex)
-        g.BeginEdit(True)
-        g.EditingControl.Text = text
-        Dim other As DataGridViewColumn = g.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.Visible AndAlso c.Index <> col)
-        g.CurrentCell = g(other.Index, g.CurrentCell.RowIndex)
-        Application.DoEvents()
-    End Sub
-
     <Fact>
     Public Sub J24_scenario_durable_goods_leisure_and_house_totals_are_stored_for_all_four()
         '住宅の合計は配偶者が100歳になる年まで

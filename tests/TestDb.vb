@@ -40,4 +40,31 @@ Module TestDb
         Next
     End Sub
 
+    '利用者と同じく、セルに入って文字を入れ、隣のセルへ移る（移れたら True）
+    Public Function TypeCell(ByVal g As DataGridView, ByVal col As Integer, ByVal row As Integer, ByVal text As String) As Boolean
+        g.Focus()
+        g.CurrentCell = g(col, row)
+        Application.DoEvents()
+        row = g.CurrentCell.RowIndex
+        g.BeginEdit(True)
+        g.EditingControl.Text = text
+        g.CurrentCell = g(If(col = 0, 1, col - 1), row)
+        Application.DoEvents()
+        Return g.CurrentCell.ColumnIndex <> col
+    End Function
+
+    'セルを選んで入力し、隣のセルへ移る（利用者と同じく、追加用の行に入ってから値を入れる）
+    Public Sub TypeCell(ByVal g As DataGridView, ByVal prop As String, ByVal row As Integer, ByVal text As String)
+        Dim col As Integer = g.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.DataPropertyName = prop).Index
+        g.Focus()
+        g.CurrentCell = g(col, row)
+        Application.DoEvents()
+        If g.CurrentCell.ColumnIndex <> col Then g.CurrentCell = g(col, g.CurrentCell.RowIndex)
+        g.BeginEdit(True)
+        g.EditingControl.Text = text
+        Dim other As DataGridViewColumn = g.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.Visible AndAlso c.Index <> col)
+        g.CurrentCell = g(other.Index, g.CurrentCell.RowIndex)
+        Application.DoEvents()
+    End Sub
+
 End Module
