@@ -1698,9 +1698,10 @@ INSERT INTO era_mst (era_mno, era) VALUES
     (3, '令和');
 
 INSERT INTO move_num_mst (move_num_mno, move_num) VALUES
-    (1, '1回'),
-    (2, '2回'),
-    (3, '3回');
+    (1, '①'),
+    (2, '②'),
+    (3, '③'),
+    (4, '④');
 
 INSERT INTO if_sel_mst (if_sel_mno, if_sel_name) VALUES
     (1, 'する'),

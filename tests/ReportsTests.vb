@@ -114,6 +114,24 @@ Public Class ReportsTests
     End Sub
 
     <Fact>
+    Public Sub FlowStock_counts_a_deposit_given_fund_one_in_the_asset_grid()
+        Exec("DELETE FROM fin_asset_tbl")
+        Dim f = OpenForm1()
+        f.main_program_tabcontrol.SelectedTab = f.financial_assets_tab
+        Application.DoEvents()
+        '金融資産の表に普通預金 800 を入れ、資金移動の一覧から ① を選ぶ
+        Dim g As DataGridView = f.financal_asset_datalist
+        TypeCell(g, "product_name", g.NewRowIndex, "普通預金")
+        TypeCell(g, "balance", 0, "800")
+        TypeCell(g, "cf_assign_no", 0, "①")
+        f.flow_stock_btn.PerformClick()
+
+        Dim doc = Book("flow_stock.xls")
+        Assert.Equal("800", Cell(doc, 1, 6, 5))   '金融資産①
+        Assert.Equal("1008", Cell(doc, 1, 7, 5))
+    End Sub
+
+    <Fact>
     Public Sub SavingGraph_on_the_living_plan_fills_the_cash_flow_sheet()
         Dim f = OpenForm1()
         f.saving_graph_btn.PerformClick()
