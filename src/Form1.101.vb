@@ -84,7 +84,7 @@ Partial Public Class Form1
                 MessageBox.Show("起動に失敗しました。", "エラー", MessageBoxButtons.OK)
             End If
 
-        Catch exp As System.InvalidOperationException
+        Catch exp As System.Exception
             MessageBox.Show(exp.Message, "エラー", MessageBoxButtons.OK)
         End Try
 

@@ -419,9 +419,8 @@ Partial Public Class Form1
                 ' document opened.
                 MessageBox.Show("起動に失敗しました。", "エラー", MessageBoxButtons.OK)
             End If
-        Catch e2 As InvalidOperationException
-            ' A missing file or no .pdf association raises Win32Exception, which is not an
-            ' InvalidOperationException and passes out of this handler.
+        Catch e2 As Exception
+            ' A missing file or no .pdf association raises Win32Exception, caught here as well.
             MessageBox.Show(e2.Message, "エラー", MessageBoxButtons.OK)
         End Try
 
@@ -452,7 +451,7 @@ Partial Public Class Form1
             Else
                 MessageBox.Show("起動に失敗しました。", "エラー", MessageBoxButtons.OK)
             End If
-        Catch e2 As InvalidOperationException
+        Catch e2 As Exception
             MessageBox.Show(e2.Message, "エラー", MessageBoxButtons.OK)
         End Try
 
@@ -483,7 +482,7 @@ Partial Public Class Form1
             Else
                 MessageBox.Show("起動に失敗しました。", "エラー", MessageBoxButtons.OK)
             End If
-        Catch e2 As InvalidOperationException
+        Catch e2 As Exception
             MessageBox.Show(e2.Message, "エラー", MessageBoxButtons.OK)
         End Try
 
@@ -512,7 +511,7 @@ Partial Public Class Form1
             Else
                 MessageBox.Show("起動に失敗しました。", "エラー", MessageBoxButtons.OK)
             End If
-        Catch e2 As InvalidOperationException
+        Catch e2 As Exception
             MessageBox.Show(e2.Message, "エラー", MessageBoxButtons.OK)
         End Try
 
@@ -541,7 +540,7 @@ Partial Public Class Form1
             Else
                 MessageBox.Show("起動に失敗しました。", "エラー", MessageBoxButtons.OK)
             End If
-        Catch e2 As InvalidOperationException
+        Catch e2 As Exception
             MessageBox.Show(e2.Message, "エラー", MessageBoxButtons.OK)
         End Try
 
@@ -570,7 +569,7 @@ Partial Public Class Form1
             Else
                 MessageBox.Show("起動に失敗しました。", "エラー", MessageBoxButtons.OK)
             End If
-        Catch e2 As InvalidOperationException
+        Catch e2 As Exception
             MessageBox.Show(e2.Message, "エラー", MessageBoxButtons.OK)
         End Try
 
@@ -601,7 +600,7 @@ Partial Public Class Form1
             Else
                 MessageBox.Show("起動に失敗しました。", "エラー", MessageBoxButtons.OK)
             End If
-        Catch e2 As InvalidOperationException
+        Catch e2 As Exception
             MessageBox.Show(e2.Message, "エラー", MessageBoxButtons.OK)
         End Try
 

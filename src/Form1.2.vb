@@ -366,7 +366,7 @@ Partial Public Class Form1
     ''' This opens the reference PDF through the shell's file association. WaitForExit holds the UI
     ''' thread, so this form does not respond until the viewer process ends. Start returns False
     ''' when no new process is started. A missing file raises Win32Exception, which the Catch here
-    ''' does not handle.
+    ''' shows as well.
     ''' </summary>
     Private Sub chi_edu_school_test_val_btn2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chi_edu_school_test_val_btn2.Click
         Dim processpsinfo As New ProcessStartInfo()
@@ -389,7 +389,7 @@ Partial Public Class Form1
                 MessageBox.Show("起動に失敗しました。", "エラー", MessageBoxButtons.OK)
             End If
 
-        Catch ex As InvalidOperationException
+        Catch ex As Exception
             MessageBox.Show(ex.Message, "エラー", MessageBoxButtons.OK)
         End Try
     End Sub
@@ -418,7 +418,7 @@ Partial Public Class Form1
                 MessageBox.Show("起動に失敗しました。", "エラー", MessageBoxButtons.OK)
             End If
 
-        Catch ex As InvalidOperationException
+        Catch ex As Exception
             MessageBox.Show(ex.Message, "エラー", MessageBoxButtons.OK)
         End Try
     End Sub
@@ -447,7 +447,7 @@ Partial Public Class Form1
                 MessageBox.Show("起動に失敗しました。", "エラー", MessageBoxButtons.OK)
             End If
 
-        Catch ex As InvalidOperationException
+        Catch ex As Exception
             MessageBox.Show(ex.Message, "エラー", MessageBoxButtons.OK)
         End Try
     End Sub
@@ -476,7 +476,7 @@ Partial Public Class Form1
                 MessageBox.Show("起動に失敗しました。", "エラー", MessageBoxButtons.OK)
             End If
 
-        Catch ex As InvalidOperationException
+        Catch ex As Exception
             MessageBox.Show(ex.Message, "エラー", MessageBoxButtons.OK)
         End Try
     End Sub
@@ -505,7 +505,7 @@ Partial Public Class Form1
                 MessageBox.Show("起動に失敗しました。", "エラー", MessageBoxButtons.OK)
             End If
 
-        Catch ex As InvalidOperationException
+        Catch ex As Exception
             MessageBox.Show(ex.Message, "エラー", MessageBoxButtons.OK)
         End Try
     End Sub
@@ -534,7 +534,7 @@ Partial Public Class Form1
                 MessageBox.Show("起動に失敗しました。", "エラー", MessageBoxButtons.OK)
             End If
 
-        Catch ex As InvalidOperationException
+        Catch ex As Exception
             MessageBox.Show(ex.Message, "エラー", MessageBoxButtons.OK)
         End Try
     End Sub
@@ -563,7 +563,7 @@ Partial Public Class Form1
                 MessageBox.Show("起動に失敗しました。", "エラー", MessageBoxButtons.OK)
             End If
 
-        Catch ex As InvalidOperationException
+        Catch ex As Exception
             MessageBox.Show(ex.Message, "エラー", MessageBoxButtons.OK)
         End Try
     End Sub

@@ -354,8 +354,8 @@ Partial Public Class Form1
     ''' <summary>
     ''' Opens the reference PDF through its file association. WaitForExit blocks the form until the
     ''' started process ends. Start returns False when no new process is started, which shows the
-    ''' failure message. Only InvalidOperationException is caught; other exceptions from Start
-    ''' propagate.
+    ''' failure message. An exception from Start (Win32Exception for a missing file or
+    ''' viewer) shows its message.
     ''' </summary>
     Private Sub maineme_chi_edu_school_test_val_btn2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles maineme_chi_edu_school_test_val_btn2.Click
         Dim pi As New System.Diagnostics.ProcessStartInfo()
@@ -376,7 +376,7 @@ Partial Public Class Form1
             Else
                 MessageBox.Show("起動に失敗しました。", "エラー", MessageBoxButtons.OK)
             End If
-        Catch e1 As System.InvalidOperationException
+        Catch e1 As System.Exception
             MessageBox.Show(e1.Message, "エラー", MessageBoxButtons.OK)
         End Try
     End Sub
@@ -402,7 +402,7 @@ Partial Public Class Form1
             Else
                 MessageBox.Show("起動に失敗しました。", "エラー", MessageBoxButtons.OK)
             End If
-        Catch e1 As System.InvalidOperationException
+        Catch e1 As System.Exception
             MessageBox.Show(e1.Message, "エラー", MessageBoxButtons.OK)
         End Try
     End Sub
@@ -424,7 +424,7 @@ Partial Public Class Form1
             Else
                 MessageBox.Show("起動に失敗しました。", "エラー", MessageBoxButtons.OK)
             End If
-        Catch e1 As System.InvalidOperationException
+        Catch e1 As System.Exception
             MessageBox.Show(e1.Message, "エラー", MessageBoxButtons.OK)
         End Try
     End Sub
@@ -446,7 +446,7 @@ Partial Public Class Form1
             Else
                 MessageBox.Show("起動に失敗しました。", "エラー", MessageBoxButtons.OK)
             End If
-        Catch e1 As System.InvalidOperationException
+        Catch e1 As System.Exception
             MessageBox.Show(e1.Message, "エラー", MessageBoxButtons.OK)
         End Try
     End Sub
@@ -468,7 +468,7 @@ Partial Public Class Form1
             Else
                 MessageBox.Show("起動に失敗しました。", "エラー", MessageBoxButtons.OK)
             End If
-        Catch e1 As System.InvalidOperationException
+        Catch e1 As System.Exception
             MessageBox.Show(e1.Message, "エラー", MessageBoxButtons.OK)
         End Try
     End Sub
@@ -490,7 +490,7 @@ Partial Public Class Form1
             Else
                 MessageBox.Show("起動に失敗しました。", "エラー", MessageBoxButtons.OK)
             End If
-        Catch e1 As System.InvalidOperationException
+        Catch e1 As System.Exception
             MessageBox.Show(e1.Message, "エラー", MessageBoxButtons.OK)
         End Try
     End Sub
@@ -512,7 +512,7 @@ Partial Public Class Form1
             Else
                 MessageBox.Show("起動に失敗しました。", "エラー", MessageBoxButtons.OK)
             End If
-        Catch e1 As System.InvalidOperationException
+        Catch e1 As System.Exception
             MessageBox.Show(e1.Message, "エラー", MessageBoxButtons.OK)
         End Try
     End Sub

@@ -488,7 +488,7 @@ Partial Public Class Form1
             Else
                 MessageBox.Show("起動に失敗しました。", "エラー", MessageBoxButtons.OK)
             End If
-        Catch ex As InvalidOperationException
+        Catch ex As Exception
             MessageBox.Show(ex.Message, "エラー", MessageBoxButtons.OK)
         End Try
 
@@ -521,7 +521,7 @@ Partial Public Class Form1
             Else
                 MessageBox.Show("起動に失敗しました。", "エラー", MessageBoxButtons.OK)
             End If
-        Catch ex As InvalidOperationException
+        Catch ex As Exception
             MessageBox.Show(ex.Message, "エラー", MessageBoxButtons.OK)
         End Try
 
@@ -550,7 +550,7 @@ Partial Public Class Form1
             Else
                 MessageBox.Show("起動に失敗しました。", "エラー", MessageBoxButtons.OK)
             End If
-        Catch ex As InvalidOperationException
+        Catch ex As Exception
             MessageBox.Show(ex.Message, "エラー", MessageBoxButtons.OK)
         End Try
 
@@ -579,7 +579,7 @@ Partial Public Class Form1
             Else
                 MessageBox.Show("起動に失敗しました。", "エラー", MessageBoxButtons.OK)
             End If
-        Catch ex As InvalidOperationException
+        Catch ex As Exception
             MessageBox.Show(ex.Message, "エラー", MessageBoxButtons.OK)
         End Try
 
@@ -608,7 +608,7 @@ Partial Public Class Form1
             Else
                 MessageBox.Show("起動に失敗しました。", "エラー", MessageBoxButtons.OK)
             End If
-        Catch ex As InvalidOperationException
+        Catch ex As Exception
             MessageBox.Show(ex.Message, "エラー", MessageBoxButtons.OK)
         End Try
 
@@ -636,7 +636,7 @@ Partial Public Class Form1
             Else
                 MessageBox.Show("起動に失敗しました。", "エラー", MessageBoxButtons.OK)
             End If
-        Catch ex As InvalidOperationException
+        Catch ex As Exception
             MessageBox.Show(ex.Message, "エラー", MessageBoxButtons.OK)
         End Try
 
@@ -664,7 +664,7 @@ Partial Public Class Form1
             Else
                 MessageBox.Show("起動に失敗しました。", "エラー", MessageBoxButtons.OK)
             End If
-        Catch ex As InvalidOperationException
+        Catch ex As Exception
             MessageBox.Show(ex.Message, "エラー", MessageBoxButtons.OK)
         End Try
 

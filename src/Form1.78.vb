@@ -79,7 +79,7 @@ Partial Public Class Form1
             Else
                 MessageBox.Show("起動に失敗しました。", "エラー", MessageBoxButtons.OK)
             End If
-        Catch ex As InvalidOperationException
+        Catch ex As Exception
             MessageBox.Show(ex.Message, "エラー", MessageBoxButtons.OK)
 
         End Try

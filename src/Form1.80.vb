@@ -362,7 +362,7 @@ Partial Public Class Form1
                 MessageBox.Show("起動に失敗しました。", _
                     "エラー", MessageBoxButtons.OK)
             End If
-        Catch Win32Ex As System.InvalidOperationException
+        Catch Win32Ex As System.Exception
             MessageBox.Show(Win32Ex.Message, _
                 "エラー", MessageBoxButtons.OK)
         End Try
@@ -386,7 +386,7 @@ Partial Public Class Form1
                 MessageBox.Show("起動に失敗しました。", _
                     "エラー", MessageBoxButtons.OK)
             End If
-        Catch Win32Ex As System.InvalidOperationException
+        Catch Win32Ex As System.Exception
             MessageBox.Show(Win32Ex.Message, _
                 "エラー", MessageBoxButtons.OK)
         End Try
@@ -410,7 +410,7 @@ Partial Public Class Form1
                 MessageBox.Show("起動に失敗しました。", _
                     "エラー", MessageBoxButtons.OK)
             End If
-        Catch Win32Ex As System.InvalidOperationException
+        Catch Win32Ex As System.Exception
             MessageBox.Show(Win32Ex.Message, _
                 "エラー", MessageBoxButtons.OK)
         End Try
@@ -434,7 +434,7 @@ Partial Public Class Form1
                 MessageBox.Show("起動に失敗しました。", _
                     "エラー", MessageBoxButtons.OK)
             End If
-        Catch Win32Ex As System.InvalidOperationException
+        Catch Win32Ex As System.Exception
             MessageBox.Show(Win32Ex.Message, _
                 "エラー", MessageBoxButtons.OK)
         End Try
@@ -458,7 +458,7 @@ Partial Public Class Form1
                 MessageBox.Show("起動に失敗しました。", _
                     "エラー", MessageBoxButtons.OK)
             End If
-        Catch Win32Ex As System.InvalidOperationException
+        Catch Win32Ex As System.Exception
             MessageBox.Show(Win32Ex.Message, _
                 "エラー", MessageBoxButtons.OK)
         End Try
@@ -482,7 +482,7 @@ Partial Public Class Form1
                 MessageBox.Show("起動に失敗しました。", _
                     "エラー", MessageBoxButtons.OK)
             End If
-        Catch Win32Ex As System.InvalidOperationException
+        Catch Win32Ex As System.Exception
             MessageBox.Show(Win32Ex.Message, _
                 "エラー", MessageBoxButtons.OK)
         End Try
@@ -506,7 +506,7 @@ Partial Public Class Form1
                 MessageBox.Show("起動に失敗しました。", _
                     "エラー", MessageBoxButtons.OK)
             End If
-        Catch Win32Ex As System.InvalidOperationException
+        Catch Win32Ex As System.Exception
             MessageBox.Show(Win32Ex.Message, _
                 "エラー", MessageBoxButtons.OK)
         End Try

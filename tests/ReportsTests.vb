@@ -5,7 +5,7 @@ Imports App = MONEY_BALANCE_PLANNING.My
 
 ''' <summary>
 ''' J31〜J35: Form1 の出力ボタンは report\ のテンプレートに家族の数字を書き、output\ に保存して Excel で見せる。
-''' 教育費参考資料のボタンは report\ の PDF を開く。
+''' 教育費参考資料のボタンは report\ の PDF を開く（Mono では開けず、そのわけをメッセージで知らせる）。
 ''' 家族1・パターン1 に配偶者と、反映が書く年ごとの行（本人の給与 2024 年 500 から毎年 10 ずつ、生活費 300）、
 ''' 金融資産①800（複利 1%）、遺族年金の入力を入れて使う。
 ''' </summary>
@@ -172,17 +172,15 @@ Public Class ReportsTests
     End Sub
 
     <Fact>
-    Public Sub Education_reference_button_opens_the_shipped_pdf()
+    Public Sub Education_reference_button_shows_why_the_shipped_pdf_did_not_open()
         Dim f = OpenForm1()
         Dim pdf As String = Path.Combine(AppPath, "report", "教育費参考資料.pdf")
         Assert.StartsWith("%PDF-", File.ReadAllText(pdf))
 
-        'Mono には PDF を開くアプリが無いので、Process.Start は見つけた PDF を開けず「アクセス拒否」(5) を返す。
-        'PDF が無ければ「ファイルが見つからない」(2) になる
-        Dim ex = Assert.ThrowsAny(Of Exception)(
-            Sub() GetType(Button).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.chi_edu_school_test_val_btn2, New Object() {EventArgs.Empty}))
-        Dim w32 = Assert.IsType(Of ComponentModel.Win32Exception)(If(ex.InnerException, ex))
-        Assert.Equal(5, w32.NativeErrorCode)
+        'Mono には PDF を開くアプリが無いので、Process.Start は見つけた PDF を開けず「Access denied」になる
+        '（PDF が無ければ「ファイルが見つからない」）。ボタンはそれをメッセージで知らせ、プログラムは続く
+        GetType(Button).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.chi_edu_school_test_val_btn2, New Object() {EventArgs.Empty})
+        Assert.Equal({"Access denied"}, Messages)
     End Sub
 
 End Class
