@@ -138,4 +138,8 @@ Partial Public Class Form6
         obj.NumCkTx(sender, e)
     End Sub
 
+    Private Sub window_close_btn_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles window_close_btn.Click
+        Me.Dispose()
+    End Sub
+
 End Class

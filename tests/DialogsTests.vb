@@ -89,6 +89,19 @@ Public Class DialogsTests
     End Sub
 
     <Fact>
+    Public Sub J20_Form6_close_button_closes_it()
+        Dim f1 = OpenForm1()
+        App.MyProject.Forms.Form6.family_no_text.Text = f1.plan_sel_family_no.Text
+        App.MyProject.Forms.Form6.fami_pat_no_text.Text = f1.sel_fami_pat_no.Text
+        App.MyProject.Forms.Form6.edu_type.Text = 2
+        App.MyProject.Forms.Form6.Show()
+        Dim f6 = App.MyProject.Forms.Form6
+
+        f6.window_close_btn.PerformClick()
+        Assert.True(f6.IsDisposed)
+    End Sub
+
+    <Fact>
     Public Sub J26_Form8_scenario_year_cost_is_stored_and_Form1_total_follows()
         Exec("INSERT INTO eme_chi_edu_tbl (family_no, fami_pat_no, emergency_pat_no, child_edu_no, child_edu_fs_no, kind_school_val, ele_school_val, mid_school_val, high_school_val, preuni_school_val, univ_school_val, all_val, upall_val, " &
              "kind1_val, kind2_val, kind3_val, kind4_val, kind5_val, kind6_val, ele1_val, ele2_val, ele3_val, ele4_val, ele5_val, ele6_val, mid1_val, mid2_val, mid3_val, high1_val, high2_val, high3_val, " &
