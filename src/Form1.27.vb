@@ -26,6 +26,9 @@ Partial Public Class Form1
     ''' entered total. It then refreshes the education totals and the overall plan.
     ''' </summary>
     Private Sub maineme_chi_edu_ele_school_val1_Validated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles maineme_chi_edu_ele_school_val1.Validated
+        ' Saves the edited row first, so the queries below read the stored values.
+        Me.Eme_chi_edu_tbl1_1BindingSource.EndEdit()
+        Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
         ' Every lookup below reads row 0. The family and pattern boxes must hold integers, and
         ' each table must return a row for them, or this handler throws.
         Dim eme_chi_edu_tbl1_1DataTable As MoneyDataSet.eme_chi_edu_tbl1_1DataTable = Me.Eme_chi_edu_tbl1_1TableAdapter.GetData(CInt(Me.plan_sel_family_no.Text), CInt(Me.sel_fami_pat_no.Text))
