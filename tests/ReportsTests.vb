@@ -5,7 +5,7 @@ Imports App = MONEY_BALANCE_PLANNING.My
 
 ''' <summary>
 ''' J31〜J35: Form1 の出力ボタンは report\ のテンプレートに家族の数字を書き、output\ に保存して Excel で見せる。
-''' 教育費参考資料のボタンは report\ の PDF を開く。
+''' 教育費参考資料のボタンは report\ の PDF を開く（Mono では開けず、そのわけをメッセージで知らせる）。
 ''' 家族1・パターン1 に配偶者と、反映が書く年ごとの行（本人の給与 2024 年 500 から毎年 10 ずつ、生活費 300）、
 ''' 金融資産①800（複利 1%）、遺族年金の入力を入れて使う。
 ''' </summary>
@@ -114,6 +114,24 @@ Public Class ReportsTests
     End Sub
 
     <Fact>
+    Public Sub FlowStock_counts_a_deposit_given_fund_one_in_the_asset_grid()
+        Exec("DELETE FROM fin_asset_tbl")
+        Dim f = OpenForm1()
+        f.main_program_tabcontrol.SelectedTab = f.financial_assets_tab
+        Application.DoEvents()
+        '金融資産の表に普通預金 800 を入れ、資金移動の一覧から ① を選ぶ
+        Dim g As DataGridView = f.financal_asset_datalist
+        TypeCell(g, "product_name", g.NewRowIndex, "普通預金")
+        TypeCell(g, "balance", 0, "800")
+        TypeCell(g, "cf_assign_no", 0, "①")
+        f.flow_stock_btn.PerformClick()
+
+        Dim doc = Book("flow_stock.xls")
+        Assert.Equal("800", Cell(doc, 1, 6, 5))   '金融資産①
+        Assert.Equal("1008", Cell(doc, 1, 7, 5))
+    End Sub
+
+    <Fact>
     Public Sub SavingGraph_on_the_living_plan_fills_the_cash_flow_sheet()
         Dim f = OpenForm1()
         f.saving_graph_btn.PerformClick()
@@ -154,17 +172,15 @@ Public Class ReportsTests
     End Sub
 
     <Fact>
-    Public Sub Education_reference_button_opens_the_shipped_pdf()
+    Public Sub Education_reference_button_shows_why_the_shipped_pdf_did_not_open()
         Dim f = OpenForm1()
         Dim pdf As String = Path.Combine(AppPath, "report", "教育費参考資料.pdf")
         Assert.StartsWith("%PDF-", File.ReadAllText(pdf))
 
-        'Mono には PDF を開くアプリが無いので、Process.Start は見つけた PDF を開けず「アクセス拒否」(5) を返す。
-        'PDF が無ければ「ファイルが見つからない」(2) になる
-        Dim ex = Assert.ThrowsAny(Of Exception)(
-            Sub() GetType(Button).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.chi_edu_school_test_val_btn2, New Object() {EventArgs.Empty}))
-        Dim w32 = Assert.IsType(Of ComponentModel.Win32Exception)(If(ex.InnerException, ex))
-        Assert.Equal(5, w32.NativeErrorCode)
+        'Mono には PDF を開くアプリが無いので、Process.Start は見つけた PDF を開けず「Access denied」になる
+        '（PDF が無ければ「ファイルが見つからない」）。ボタンはそれをメッセージで知らせ、プログラムは続く
+        GetType(Button).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.chi_edu_school_test_val_btn2, New Object() {EventArgs.Empty})
+        Assert.Equal({"Access denied"}, Messages)
     End Sub
 
 End Class
