@@ -1367,6 +1367,12 @@ Partial Public Class Form1
         Me.EmeloantblBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
         Me.Eme_loan_tblTableAdapter.Fill(Me.MoneyDataSet.eme_loan_tbl, CInt(plan_sel_family_no.Text), CInt(sel_fami_pat_no.Text))
+        'ローン合計：当初借入額の合計
+        Dim loan_all As Double
+        For Each r As DataRow In Me.MoneyDataSet.eme_loan_tbl.Rows
+            loan_all += cf_val(r, "original_loan")
+        Next
+        eme_total_up(eme_loan_text, loan_all)
     End Sub
 
 #End Region
@@ -1435,6 +1441,7 @@ Partial Public Class Form1
         Me.EmereinterdtblBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
         Me.Eme_re_interd_tblTableAdapter.Fill(Me.MoneyDataSet.eme_re_interd_tbl, CInt(plan_sel_family_no.Text), CInt(sel_fami_pat_no.Text))
+        eme_inc_sum(Me.MoneyDataSet.eme_re_interd_tbl, "re_interd_fs_no", "disp_income", "end_age", "re_interd_up_per", eme_re_interd_allyear, eme_re_interd_yearall)
     End Sub
 
 #End Region
@@ -1499,6 +1506,8 @@ Partial Public Class Form1
         Me.EmetmpincometblBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
         Me.Eme_tmp_income_tblTableAdapter.Fill(Me.MoneyDataSet.eme_tmp_income_tbl, CInt(plan_sel_family_no.Text), CInt(sel_fami_pat_no.Text))
+        '一時的な所得は受取年齢（開始年齢）の年だけ
+        eme_inc_sum(Me.MoneyDataSet.eme_tmp_income_tbl, "tmp_income_fs_no", "disp_income", "start_age", "tmp_inc_up_per", eme_tmp_income_allyear, eme_tmp_income_yearall)
     End Sub
 
 #End Region
@@ -1567,6 +1576,7 @@ Partial Public Class Form1
         Me.EmeanoincometblBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
         Me.Eme_ano_income_tblTableAdapter.Fill(Me.MoneyDataSet.eme_ano_income_tbl, CInt(plan_sel_family_no.Text), CInt(sel_fami_pat_no.Text))
+        eme_inc_sum(Me.MoneyDataSet.eme_ano_income_tbl, "ano_income_fs_no", "disp_income", "end_age", "ano_inc_up_per", eme_ano_income_allyear, eme_ano_income_yearall)
     End Sub
 
 #End Region
@@ -1633,6 +1643,7 @@ Partial Public Class Form1
         Me.EmesocinstblBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
         Me.Eme_soc_ins_tblTableAdapter.Fill(Me.MoneyDataSet.eme_soc_ins_tbl, CInt(plan_sel_family_no.Text), CInt(sel_fami_pat_no.Text))
+        eme_inc_sum(Me.MoneyDataSet.eme_soc_ins_tbl, "soc_ins_fs_no", "soc_ins_val", "end_age", "", eme_soc_ins_allyear, eme_soc_ins_yearall)
     End Sub
 
 #End Region
@@ -1699,9 +1710,40 @@ Partial Public Class Form1
         Me.EmetaxtblBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
         Me.Eme_tax_tblTableAdapter.Fill(Me.MoneyDataSet.eme_tax_tbl, CInt(plan_sel_family_no.Text), CInt(sel_fami_pat_no.Text))
+        eme_inc_sum(Me.MoneyDataSet.eme_tax_tbl, "tax_fs_no", "tax_val", "end_age", "", eme_tax_allyear, eme_tax_yearall)
     End Sub
 
 #End Region
+
+    'もしもの時の収入の一覧 dt の合計：反映と同じく、対象者（fs_col）が開始年齢から終了年齢（end_col）になる年までの
+    '各年の額（val_col を上昇率 up_col、空の時は行の growth_rate で基準年から上げた額）を、基準年からの合計金額
+    '（all_box）と基準年の年間合計（year_box）に足して保存し、タブの合計（cals.eme_inc_cals）を出す
+    Private Sub eme_inc_sum(ByVal dt As DataTable, ByVal fs_col As String, ByVal val_col As String, ByVal end_col As String, ByVal up_col As String, ByVal all_box As TextBox, ByVal year_box As TextBox)
+        Dim all As Double
+        Dim year As Double
+        cf_begin()
+        For Each r As DataRow In dt.Rows
+            Dim per As Double = If(up_col = "", cf_val(r, "growth_rate"), cf_val(cf_in, up_col))
+            For Each kv As KeyValuePair(Of Integer, Double) In cf_span(cf_str(r, fs_col), cf_val(r, "start_age"), cf_val(r, end_col), cf_val(r, val_col), per)
+                all += kv.Value
+                If kv.Key = cf_base Then year += kv.Value
+            Next
+        Next
+        eme_total_up(all_box, all)
+        eme_total_up(year_box, year)
+        cals.plan_sel_family_no = plan_sel_family_no
+        cals.sel_fami_pat_no = sel_fami_pat_no
+        cals.eme_inc_cals(Me)
+    End Sub
+
+    'もしもの時の合計 val（四捨五入）を、欄 box が結び付いたパターンの列に保存し（AllControl_Click と同じく行を読み直して
+    '1列だけ変える）、パターンの行を読み直して欄に出す
+    Private Sub eme_total_up(ByVal box As TextBox, ByVal val As Double)
+        Dim d As moneyDataSet.fam_pat_tblDataTable = Fam_pat_tblTableAdapter.GetDataBy1(CInt(plan_sel_family_no.Text), CInt(sel_fami_pat_no.Text))
+        d.Rows(0).Item(box.DataBindings("Text").BindingMemberInfo.BindingField) = Math.Round(val, 0, MidpointRounding.AwayFromZero)
+        Fam_pat_tblTableAdapter.Update(d)
+        Fam_pat_tbl_f1TableAdapter.Fill(MoneyDataSet.fam_pat_tbl_f1, CInt(plan_sel_family_no.Text), CInt(sel_fami_pat_no.Text))
+    End Sub
 
 #Region "future_income_datalist"
     Private Sub future_income_datalist_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles future_income_datalist.CellEnter

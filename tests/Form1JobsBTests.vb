@@ -186,6 +186,39 @@ Public Class Form1JobsBTests
     End Sub
 
     <Fact>
+    Public Sub J23_emergency_loan_and_income_totals_are_stored_and_added_up()
+        Exec("UPDATE increase_budget_in_tbl SET re_interd_up_per = 2 WHERE family_no = 1 AND fami_pat_no = 1")
+        Dim f = OpenForm1()
+        SelectTab(f, f.emergency_tab)
+        TypeCell(f.eme_loan_datalist, "original_loan", f.eme_loan_datalist.NewRowIndex, "2000000")
+        TypeCell(f.eme_loan_datalist, "annual_pay", 0, "240000")
+        Dim g As DataGridView = f.eme_re_interd_datalist
+        TypeCell(g, "re_interd_fs_no", g.NewRowIndex, "山田 太郎")
+        TypeCell(g, "start_age", 0, "45")
+        TypeCell(g, "end_age", 0, "60")
+        TypeCell(g, "disp_income", 0, "500000")
+        g = f.eme_tax_datalist
+        TypeCell(g, "tax_fs_no", g.NewRowIndex, "山田 太郎")
+        TypeCell(g, "start_age", 0, "43")
+        TypeCell(g, "end_age", 0, "44")
+        TypeCell(g, "tax_val", 0, "100000")
+
+        '本人は基準年2024年に43歳：利子等は45歳（2026年）から60歳（2041年）まで毎年2%上がり、税金は2024年と2025年
+        Dim re_int As Integer = CInt(Math.Round(Enumerable.Range(2, 16).Sum(Function(k) 500000 * 1.02 ^ k), 0, MidpointRounding.AwayFromZero))
+        Dim where As String = " FROM fam_pat_tbl WHERE family_no = 1 AND fami_pat_no = 1"
+        Assert.Equal(2000000, CInt(Scalar("SELECT eme_loan_all" & where)))
+        Assert.Equal(re_int, CInt(Scalar("SELECT eme_re_int_all" & where)))
+        Assert.Equal(0, CInt(Scalar("SELECT eme_re_int_yearall" & where)))
+        Assert.Equal(200000, CInt(Scalar("SELECT eme_tax_all" & where)))
+        Assert.Equal(100000, CInt(Scalar("SELECT eme_tax_yearall" & where)))
+        '合計（cals.eme_inc_cals）
+        Assert.Equal(re_int + 200000, CInt(Scalar("SELECT eme_disp_all" & where)))
+        Assert.Equal(100000, CInt(Scalar("SELECT eme_disp_yearall" & where)))
+        Assert.Equal((re_int + 200000).ToString(), f.eme_income_tab_allyear.Text)
+        Assert.Empty(Messages)
+    End Sub
+
+    <Fact>
     Public Sub J24_scenario_house_goods_leisure_and_second_life_are_stored_for_all_four()
         Dim f = OpenForm1()
         Dim scenarios = New Object() {
