@@ -8253,6 +8253,7 @@ Partial Class Form1
         '
         'maineme_second_life_all
         '
+        Me.maineme_second_life_all.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.EmergencypattblBindingSource, "second_life_all", True))
         Me.maineme_second_life_all.Location = New System.Drawing.Point(115, 3)
         Me.maineme_second_life_all.Name = "maineme_second_life_all"
         Me.maineme_second_life_all.ReadOnly = True

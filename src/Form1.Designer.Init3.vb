@@ -4052,6 +4052,7 @@ Partial Class Form1
         '
         'subeme_second_life_all
         '
+        Me.subeme_second_life_all.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Emergencypattbl1BindingSource, "second_life_all", True))
         Me.subeme_second_life_all.Location = New System.Drawing.Point(115, 3)
         Me.subeme_second_life_all.Name = "subeme_second_life_all"
         Me.subeme_second_life_all.ReadOnly = True
@@ -9162,6 +9163,7 @@ Partial Class Form1
         '
         'maininc_second_life_all
         '
+        Me.maininc_second_life_all.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Emergencypattbl2BindingSource, "second_life_all", True))
         Me.maininc_second_life_all.Location = New System.Drawing.Point(115, 3)
         Me.maininc_second_life_all.Name = "maininc_second_life_all"
         Me.maininc_second_life_all.ReadOnly = True

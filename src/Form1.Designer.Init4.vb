@@ -5045,6 +5045,7 @@ Partial Class Form1
         '
         'subinc_second_life_all
         '
+        Me.subinc_second_life_all.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Emergencypattbl3BindingSource, "second_life_all", True))
         Me.subinc_second_life_all.Location = New System.Drawing.Point(115, 3)
         Me.subinc_second_life_all.Name = "subinc_second_life_all"
         Me.subinc_second_life_all.ReadOnly = True

@@ -904,7 +904,8 @@ CREATE TABLE emergency_pat_tbl (
     house_chk INTEGER,
     leisure_chk INTEGER,
     second_life_chk INTEGER,
-    child_edu_chk INTEGER
+    child_edu_chk INTEGER,
+    second_life_all INTEGER
 );
 CREATE TABLE era_mst (
     era_mno INTEGER PRIMARY KEY AUTOINCREMENT,
@@ -1971,7 +1972,8 @@ UPDATE emergency_pat_tbl SET
     house_chk = 0,
     leisure_chk = 0,
     second_life_chk = 0,
-    child_edu_chk = 0
+    child_edu_chk = 0,
+    second_life_all = 0
 WHERE family_no = 1;
 
 INSERT INTO arrd_found_tbl (family_no, fami_pat_no, emergency_pat_no, death_arr_fund_val, care_u65_val, care_o65_val, care_val1, care_val2) VALUES

@@ -61,6 +61,8 @@ Partial Public Class moneyDataSet
         
         Private columnchild_edu_chk As Global.System.Data.DataColumn
         
+        Private columnsecond_life_all As Global.System.Data.DataColumn
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New()
@@ -305,6 +307,14 @@ Partial Public Class moneyDataSet
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property second_life_allColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnsecond_life_all
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
          Global.System.ComponentModel.Browsable(false)>  _
         Public ReadOnly Property Count() As Integer
@@ -398,6 +408,7 @@ Partial Public Class moneyDataSet
             Me.columnleisure_chk = MyBase.Columns("leisure_chk")
             Me.columnsecond_life_chk = MyBase.Columns("second_life_chk")
             Me.columnchild_edu_chk = MyBase.Columns("child_edu_chk")
+            Me.columnsecond_life_all = MyBase.Columns("second_life_all")
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -455,6 +466,8 @@ Partial Public Class moneyDataSet
             MyBase.Columns.Add(Me.columnsecond_life_chk)
             Me.columnchild_edu_chk = New Global.System.Data.DataColumn("child_edu_chk", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnchild_edu_chk)
+            Me.columnsecond_life_all = New Global.System.Data.DataColumn("second_life_all", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnsecond_life_all)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnid}, true))
             Me.columnid.AutoIncrement = true
             Me.columnid.AutoIncrementSeed = -1

@@ -253,6 +253,31 @@ Public Class Form1JobsBTests
     End Sub
 
     <Fact>
+    Public Sub J24_scenario_second_life_total_survives_a_change_entry()
+        '本人万が一のセカンドライフは配偶者の年齢で数える
+        Exec("INSERT INTO fam_stru_tbl (family_no, fami_pat_no, fam_stru_no, fam_name, relation_mno, fam_birthday, sex_mno, age) VALUES (1, 1, 2, '山田 花子', '配偶者', '1984/01/10', '女', 40)")
+        Dim f = OpenForm1()
+        SelectTab(f, f.maineme_future_lifeeve_tab)
+        Dim g As DataGridView = f.maineme_second_life_datalist
+        TypeCell(g, "yutori_start_age", g.NewRowIndex, "65")
+        TypeCell(g, "add_liv_cost", 0, "100000")
+        Type(f.maineme_leisure_chg, "50000", f.maineme_second_life_chg)
+        Type(f.maineme_second_life_chg, "30000", f.maineme_leisure_chg)
+
+        '配偶者は基準年2024年に40歳：65歳（2049年）から100歳（2084年）までの36年
+        Dim where As String = " FROM emergency_pat_tbl WHERE family_no = 1 AND fami_pat_no = 1 AND emergency_pat_no = 1"
+        Assert.Equal(3600000, CInt(Scalar("SELECT second_life_all" & where)))
+        Assert.Equal(30000, CInt(Scalar("SELECT second_life_val" & where)))
+        Assert.Equal(50000, CInt(Scalar("SELECT leisure_val" & where)))
+        '開き直しても、合計と変更はそれぞれの欄に
+        f.Dispose()
+        f = OpenForm1()
+        SelectTab(f, f.maineme_future_lifeeve_tab)
+        Assert.Equal("3600000", f.maineme_second_life_all.Text)
+        Assert.Equal("30000", f.maineme_second_life_chg.Text)
+    End Sub
+
+    <Fact>
     Public Sub J25_scenario_child_support_and_death_and_care_funds_are_stored()
         AddChild(2, "山田 一郎", "子供１", "2015/06/10", 8)
         Dim f = OpenForm1()

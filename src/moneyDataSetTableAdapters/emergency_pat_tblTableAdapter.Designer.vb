@@ -214,7 +214,7 @@ Namespace moneyDataSetTableAdapters
             Me._commandCollection(0).CommandText = "SELECT id, family_no, fami_pat_no, emergency_pat_no, emergency_patern, durable_goods_exist, durable_"& _ 
                 "goods_val, leisure_exist, leisure_val, second_life_exist, second_life_val, housing_all, education_al"& _ 
                 "l, help_all, durable_goods_all, leisure_all, care_all, arrd_found_c1_chk, arrd_found_c2_chk, arrd_fo"& _ 
-                "und_chk, child_mar_chk, durable_goods_chk, house_chk, leisure_chk, second_life_chk, child_edu_chk FR"& _ 
+                "und_chk, child_mar_chk, durable_goods_chk, house_chk, leisure_chk, second_life_chk, child_edu_chk, second_life_all FR"& _ 
                 "OM emergency_pat_tbl WHERE (family_no = @family_no) AND (fami_pat_no = @fami_pat_no) AND (emergency_"& _ 
                 "pat_no = 1)"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
@@ -262,10 +262,10 @@ Namespace moneyDataSetTableAdapters
             Me._commandCollection(5).Parameters.Add("@Original_fami_pat_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(6) = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._commandCollection(6).Connection = Me.Connection
-            Me._commandCollection(6).CommandText = "UPDATE emergency_pat_tbl SET second_life_val = @second_life_val WHERE (family_no = @Original_family_"& _ 
+            Me._commandCollection(6).CommandText = "UPDATE emergency_pat_tbl SET second_life_all = @second_life_all WHERE (family_no = @Original_family_"& _ 
                 "no) AND (fami_pat_no = @Original_fami_pat_no) AND (emergency_pat_no = 1)"
             Me._commandCollection(6).CommandType = Global.System.Data.CommandType.Text
-            Me._commandCollection(6).Parameters.Add("@second_life_val", Global.System.Data.SqlDbType.Int)
+            Me._commandCollection(6).Parameters.Add("@second_life_all", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(6).Parameters.Add("@Original_family_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(6).Parameters.Add("@Original_fami_pat_no", Global.System.Data.SqlDbType.Int)
         End Sub
@@ -411,9 +411,9 @@ Namespace moneyDataSetTableAdapters
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Overridable Function second_life_all_up(ByVal second_life_val As Integer, ByVal Original_family_no As Integer, ByVal Original_fami_pat_no As Integer) As Integer
+        Public Overloads Overridable Function second_life_all_up(ByVal second_life_all As Integer, ByVal Original_family_no As Integer, ByVal Original_fami_pat_no As Integer) As Integer
             Dim command As Global.System.Data.SqlServerCe.SqlCeCommand = Me.CommandCollection(6)
-            command.Parameters(0).Value = CType(second_life_val,Integer)
+            command.Parameters(0).Value = CType(second_life_all,Integer)
             command.Parameters(1).Value = CType(Original_family_no,Integer)
             command.Parameters(2).Value = CType(Original_fami_pat_no,Integer)
             Dim previousConnectionState As Global.System.Data.ConnectionState = command.Connection.State
@@ -655,7 +655,7 @@ Namespace moneyDataSetTableAdapters
             Me._commandCollection(0).CommandText = "SELECT id, family_no, fami_pat_no, emergency_pat_no, emergency_patern, durable_goods_exist, durable_"& _ 
                 "goods_val, leisure_exist, leisure_val, second_life_exist, second_life_val, housing_all, education_al"& _ 
                 "l, help_all, durable_goods_all, leisure_all, care_all, arrd_found_c1_chk, arrd_found_c2_chk, child_m"& _ 
-                "ar_chk, arrd_found_chk, durable_goods_chk, house_chk, leisure_chk, second_life_chk, child_edu_chk FR"& _ 
+                "ar_chk, arrd_found_chk, durable_goods_chk, house_chk, leisure_chk, second_life_chk, child_edu_chk, second_life_all FR"& _ 
                 "OM emergency_pat_tbl WHERE (family_no = @family_no) AND (fami_pat_no = @fami_pat_no) AND (emergency_"& _ 
                 "pat_no = 2)"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
@@ -703,10 +703,10 @@ Namespace moneyDataSetTableAdapters
             Me._commandCollection(5).Parameters.Add("@Original_fami_pat_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(6) = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._commandCollection(6).Connection = Me.Connection
-            Me._commandCollection(6).CommandText = "UPDATE emergency_pat_tbl SET second_life_val = @second_life_val WHERE (family_no = @Original_family_"& _ 
+            Me._commandCollection(6).CommandText = "UPDATE emergency_pat_tbl SET second_life_all = @second_life_all WHERE (family_no = @Original_family_"& _ 
                 "no) AND (fami_pat_no = @Original_fami_pat_no) AND (emergency_pat_no = 2)"
             Me._commandCollection(6).CommandType = Global.System.Data.CommandType.Text
-            Me._commandCollection(6).Parameters.Add("@second_life_val", Global.System.Data.SqlDbType.Int)
+            Me._commandCollection(6).Parameters.Add("@second_life_all", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(6).Parameters.Add("@Original_family_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(6).Parameters.Add("@Original_fami_pat_no", Global.System.Data.SqlDbType.Int)
         End Sub
@@ -852,9 +852,9 @@ Namespace moneyDataSetTableAdapters
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Overridable Function second_life_all_up(ByVal second_life_val As Integer, ByVal Original_family_no As Integer, ByVal Original_fami_pat_no As Integer) As Integer
+        Public Overloads Overridable Function second_life_all_up(ByVal second_life_all As Integer, ByVal Original_family_no As Integer, ByVal Original_fami_pat_no As Integer) As Integer
             Dim command As Global.System.Data.SqlServerCe.SqlCeCommand = Me.CommandCollection(6)
-            command.Parameters(0).Value = CType(second_life_val,Integer)
+            command.Parameters(0).Value = CType(second_life_all,Integer)
             command.Parameters(1).Value = CType(Original_family_no,Integer)
             command.Parameters(2).Value = CType(Original_fami_pat_no,Integer)
             Dim previousConnectionState As Global.System.Data.ConnectionState = command.Connection.State
@@ -1096,7 +1096,7 @@ Namespace moneyDataSetTableAdapters
             Me._commandCollection(0).CommandText = "SELECT id, family_no, fami_pat_no, emergency_pat_no, emergency_patern, durable_goods_exist, durable_"& _ 
                 "goods_val, leisure_exist, leisure_val, second_life_exist, second_life_val, housing_all, education_al"& _ 
                 "l, help_all, durable_goods_all, leisure_all, care_all, arrd_found_c1_chk, arrd_found_c2_chk, arrd_fo"& _ 
-                "und_chk, child_mar_chk, durable_goods_chk, house_chk, leisure_chk, second_life_chk, child_edu_chk FR"& _ 
+                "und_chk, child_mar_chk, durable_goods_chk, house_chk, leisure_chk, second_life_chk, child_edu_chk, second_life_all FR"& _ 
                 "OM emergency_pat_tbl WHERE (family_no = @family_no) AND (fami_pat_no = @fami_pat_no) AND (emergency_"& _ 
                 "pat_no = 3)"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
@@ -1144,10 +1144,10 @@ Namespace moneyDataSetTableAdapters
             Me._commandCollection(5).Parameters.Add("@Original_fami_pat_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(6) = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._commandCollection(6).Connection = Me.Connection
-            Me._commandCollection(6).CommandText = "UPDATE emergency_pat_tbl SET second_life_val = @second_life_val WHERE (family_no = @Original_family_"& _ 
+            Me._commandCollection(6).CommandText = "UPDATE emergency_pat_tbl SET second_life_all = @second_life_all WHERE (family_no = @Original_family_"& _ 
                 "no) AND (fami_pat_no = @Original_fami_pat_no) AND (emergency_pat_no = 3)"
             Me._commandCollection(6).CommandType = Global.System.Data.CommandType.Text
-            Me._commandCollection(6).Parameters.Add("@second_life_val", Global.System.Data.SqlDbType.Int)
+            Me._commandCollection(6).Parameters.Add("@second_life_all", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(6).Parameters.Add("@Original_family_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(6).Parameters.Add("@Original_fami_pat_no", Global.System.Data.SqlDbType.Int)
         End Sub
@@ -1293,9 +1293,9 @@ Namespace moneyDataSetTableAdapters
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Overridable Function second_life_all_up(ByVal second_life_val As Integer, ByVal Original_family_no As Integer, ByVal Original_fami_pat_no As Integer) As Integer
+        Public Overloads Overridable Function second_life_all_up(ByVal second_life_all As Integer, ByVal Original_family_no As Integer, ByVal Original_fami_pat_no As Integer) As Integer
             Dim command As Global.System.Data.SqlServerCe.SqlCeCommand = Me.CommandCollection(6)
-            command.Parameters(0).Value = CType(second_life_val,Integer)
+            command.Parameters(0).Value = CType(second_life_all,Integer)
             command.Parameters(1).Value = CType(Original_family_no,Integer)
             command.Parameters(2).Value = CType(Original_fami_pat_no,Integer)
             Dim previousConnectionState As Global.System.Data.ConnectionState = command.Connection.State
@@ -1537,7 +1537,7 @@ Namespace moneyDataSetTableAdapters
             Me._commandCollection(0).CommandText = "SELECT id, family_no, fami_pat_no, emergency_pat_no, emergency_patern, durable_goods_exist, durable_"& _ 
                 "goods_val, leisure_exist, leisure_val, second_life_exist, second_life_val, housing_all, education_al"& _ 
                 "l, help_all, durable_goods_all, leisure_all, care_all, arrd_found_c1_chk, arrd_found_c2_chk, arrd_fo"& _ 
-                "und_chk, child_mar_chk, durable_goods_chk, house_chk, leisure_chk, second_life_chk, child_edu_chk FR"& _ 
+                "und_chk, child_mar_chk, durable_goods_chk, house_chk, leisure_chk, second_life_chk, child_edu_chk, second_life_all FR"& _ 
                 "OM emergency_pat_tbl WHERE (family_no = @family_no) AND (fami_pat_no = @fami_pat_no) AND (emergency_"& _ 
                 "pat_no = 4)"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
@@ -1585,10 +1585,10 @@ Namespace moneyDataSetTableAdapters
             Me._commandCollection(5).Parameters.Add("@Original_fami_pat_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(6) = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._commandCollection(6).Connection = Me.Connection
-            Me._commandCollection(6).CommandText = "UPDATE emergency_pat_tbl SET second_life_val = @second_life_val WHERE (family_no = @Original_family_"& _ 
+            Me._commandCollection(6).CommandText = "UPDATE emergency_pat_tbl SET second_life_all = @second_life_all WHERE (family_no = @Original_family_"& _ 
                 "no) AND (fami_pat_no = @Original_fami_pat_no) AND (emergency_pat_no = 4)"
             Me._commandCollection(6).CommandType = Global.System.Data.CommandType.Text
-            Me._commandCollection(6).Parameters.Add("@second_life_val", Global.System.Data.SqlDbType.Int)
+            Me._commandCollection(6).Parameters.Add("@second_life_all", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(6).Parameters.Add("@Original_family_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(6).Parameters.Add("@Original_fami_pat_no", Global.System.Data.SqlDbType.Int)
         End Sub
@@ -1734,9 +1734,9 @@ Namespace moneyDataSetTableAdapters
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Overridable Function second_life_all_up(ByVal second_life_val As Integer, ByVal Original_family_no As Integer, ByVal Original_fami_pat_no As Integer) As Integer
+        Public Overloads Overridable Function second_life_all_up(ByVal second_life_all As Integer, ByVal Original_family_no As Integer, ByVal Original_fami_pat_no As Integer) As Integer
             Dim command As Global.System.Data.SqlServerCe.SqlCeCommand = Me.CommandCollection(6)
-            command.Parameters(0).Value = CType(second_life_val,Integer)
+            command.Parameters(0).Value = CType(second_life_all,Integer)
             command.Parameters(1).Value = CType(Original_family_no,Integer)
             command.Parameters(2).Value = CType(Original_fami_pat_no,Integer)
             Dim previousConnectionState As Global.System.Data.ConnectionState = command.Connection.State
