@@ -133,6 +133,7 @@ Partial Public Class Form1
         Me.Validate()
         Me.PaymenttblBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
+        cf_total(AddressOf cf_payment, "values", payment_year_all, payment_allyear)
     End Sub
 
     Private Sub Utilities_costTextBox_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Utilities_costTextBox.Validating
@@ -143,6 +144,7 @@ Partial Public Class Form1
         Me.Validate()
         Me.PaymenttblBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
+        cf_total(AddressOf cf_payment, "values", payment_year_all, payment_allyear)
     End Sub
 
     Private Sub Line_news_costTextBox_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Line_news_costTextBox.Validating
@@ -153,6 +155,7 @@ Partial Public Class Form1
         Me.Validate()
         Me.PaymenttblBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
+        cf_total(AddressOf cf_payment, "values", payment_year_all, payment_allyear)
     End Sub
 
     Private Sub Conv_goods_costTextBox_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Conv_goods_costTextBox.Validating
@@ -163,6 +166,7 @@ Partial Public Class Form1
         Me.Validate()
         Me.PaymenttblBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
+        cf_total(AddressOf cf_payment, "values", payment_year_all, payment_allyear)
     End Sub
 
     Private Sub Medical_costTextBox_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Medical_costTextBox.Validating
@@ -173,6 +177,7 @@ Partial Public Class Form1
         Me.Validate()
         Me.PaymenttblBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
+        cf_total(AddressOf cf_payment, "values", payment_year_all, payment_allyear)
     End Sub
 
 #End Region

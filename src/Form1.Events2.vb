@@ -64,6 +64,8 @@ Partial Public Class Form1
         Me.FinassettblBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
         Me.Fin_asset_tblTableAdapter.Fill(Me.MoneyDataSet.fin_asset_tbl, CInt(plan_sel_family_no.Text), CInt(sel_fami_pat_no.Text))
+        '金融資産合計は残高の合計
+        pat_total(financal_asset_all, cf_sum(Me.MoneyDataSet.fin_asset_tbl, "balance"))
     End Sub
 
 #End Region
@@ -232,6 +234,8 @@ Partial Public Class Form1
         Me.LoantblBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
         Me.Loan_tblTableAdapter1.Fill(Me.MoneyDataSet.loan_tbl, CInt(plan_sel_family_no.Text), CInt(sel_fami_pat_no.Text))
+        'ローン合計は当初借入額の合計
+        pat_total(loan_allyear_text, cf_sum(Me.MoneyDataSet.loan_tbl, "original_loan"))
     End Sub
 
 #End Region
@@ -505,6 +509,7 @@ Partial Public Class Form1
         Me.AllincometblBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
         Me.All_income_tblTableAdapter.Fill(Me.MoneyDataSet.all_income_tbl, CInt(plan_sel_family_no.Text), CInt(sel_fami_pat_no.Text))
+        cf_total(AddressOf cf_all_income, "values", all_income_allyear, all_income_yearall)
         cals.plan_sel_family_no = plan_sel_family_no
         cals.sel_fami_pat_no = sel_fami_pat_no
         cals.inc_cals(Me)
@@ -568,6 +573,7 @@ Partial Public Class Form1
         Me.OthincometblBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
         Me.Oth_income_tblTableAdapter.Fill(Me.MoneyDataSet.oth_income_tbl, CInt(plan_sel_family_no.Text), CInt(sel_fami_pat_no.Text))
+        cf_total(AddressOf cf_oth_income, "values", oth_income_allyear, oth_income_yearall)
         cals.plan_sel_family_no = plan_sel_family_no
         cals.sel_fami_pat_no = sel_fami_pat_no
         cals.inc_cals(Me)
@@ -627,6 +633,7 @@ Partial Public Class Form1
         Me.ReinterdtblBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
         Me.Re_interd_tblTableAdapter.Fill(Me.MoneyDataSet.re_interd_tbl, CInt(plan_sel_family_no.Text), CInt(sel_fami_pat_no.Text))
+        cf_total(AddressOf cf_reint, "values", re_interd_allyear, re_interd_yearall)
         cals.plan_sel_family_no = plan_sel_family_no
         cals.sel_fami_pat_no = sel_fami_pat_no
         cals.inc_cals(Me)
@@ -682,6 +689,7 @@ Partial Public Class Form1
         Me.TmpimcometblBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
         Me.Tmp_imcome_tblTableAdapter.Fill(Me.MoneyDataSet.tmp_imcome_tbl, CInt(plan_sel_family_no.Text), CInt(sel_fami_pat_no.Text))
+        cf_total(AddressOf cf_tmp_income, "values", tmp_income_allyear, tmp_income_yearall)
         cals.plan_sel_family_no = plan_sel_family_no
         cals.sel_fami_pat_no = sel_fami_pat_no
         cals.inc_cals(Me)
@@ -741,6 +749,7 @@ Partial Public Class Form1
         Me.AnoimcometblBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
         Me.Ano_imcome_tblTableAdapter.Fill(Me.MoneyDataSet.ano_imcome_tbl, CInt(plan_sel_family_no.Text), CInt(sel_fami_pat_no.Text))
+        cf_total(AddressOf cf_ano_income, "values", ano_income_allyear, ano_income_yearall)
         cals.plan_sel_family_no = plan_sel_family_no
         cals.sel_fami_pat_no = sel_fami_pat_no
         cals.inc_cals(Me)
@@ -798,6 +807,7 @@ Partial Public Class Form1
         Me.SocinstblBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
         Me.Soc_ins_tblTableAdapter.Fill(Me.MoneyDataSet.soc_ins_tbl, CInt(plan_sel_family_no.Text), CInt(sel_fami_pat_no.Text))
+        cf_total(AddressOf cf_soc_ins, "value", soc_ins_allyear, soc_ins_yearall)
         cals.plan_sel_family_no = plan_sel_family_no
         cals.sel_fami_pat_no = sel_fami_pat_no
         cals.inc_cals(Me)
@@ -855,6 +865,7 @@ Partial Public Class Form1
         Me.TaxtblBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
         Me.Tax_tblTableAdapter.Fill(Me.MoneyDataSet.tax_tbl, CInt(plan_sel_family_no.Text), CInt(sel_fami_pat_no.Text))
+        cf_total(AddressOf cf_tax, "value", tax_allyear, tax_yearall, "yaer")
         cals.plan_sel_family_no = plan_sel_family_no
         cals.sel_fami_pat_no = sel_fami_pat_no
         cals.inc_cals(Me)
@@ -978,6 +989,7 @@ Partial Public Class Form1
         Me.HousetblBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
         Me.House_tblTableAdapter.Fill(Me.MoneyDataSet.house_tbl, CInt(plan_sel_family_no.Text), CInt(sel_fami_pat_no.Text))
+        cf_total(Sub() cf_house(0), "house_all", house_all)
     End Sub
 
 #End Region
@@ -1047,6 +1059,7 @@ Partial Public Class Form1
         Me.DurablegoodstblBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
         Me.Durable_goods_tblTableAdapter.Fill(Me.MoneyDataSet.durable_goods_tbl, CInt(plan_sel_family_no.Text), CInt(sel_fami_pat_no.Text))
+        cf_total(Sub() cf_durable(0), "values", durable_goods_all)
     End Sub
 
 #End Region
@@ -1116,6 +1129,7 @@ Partial Public Class Form1
         Me.LeisuretblBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
         Me.Leisure_tblTableAdapter.Fill(Me.MoneyDataSet.leisure_tbl, CInt(plan_sel_family_no.Text), CInt(sel_fami_pat_no.Text))
+        cf_total(Sub() cf_leisure(0), "values", leisure_all)
     End Sub
 
 #End Region
@@ -1155,6 +1169,7 @@ Partial Public Class Form1
         Me.SecondlifetblBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
         Me.Second_life_tblTableAdapter.Fill(Me.MoneyDataSet.second_life_tbl, CInt(plan_sel_family_no.Text), CInt(sel_fami_pat_no.Text))
+        cf_total(Sub() cf_second_life(0), "values", second_life_all)
     End Sub
 
 #End Region

@@ -9,6 +9,8 @@ Partial Public Class Form1
     Private cf_end As Integer      '計算の最終年（本人が100歳になる年）
     Private cf_pay As DataRow      'increase_budget_pay_tbl の行（無い時は Nothing）
     Private cf_in As DataRow       'increase_budget_in_tbl の行（無い時は Nothing）
+    Private cf_only As Boolean     '合計だけを出す時（cf_total）は True：年ごとのテーブルを消さず保存もしない
+    Private cf_built As DataTable  'cf_only の時に作った年ごとの行
 
     '反映ボタン押下時：計算する項目を選ぶ画面を開く
     Private Sub reflect_btn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles reflect_btn.Click
@@ -169,6 +171,7 @@ Partial Public Class Form1
 
     '年ごとのテーブル tbl からこのパターンの行（eme_col を渡した時はそのパターン番号 eme_no の行だけ）を消す
     Private Sub cf_del(ByVal tbl As String, Optional ByVal eme_col As String = "", Optional ByVal eme_no As Integer = 0)
+        If cf_only Then Exit Sub
         Using conn As New SqlCeConnection(My.MySettings.Default.moneyConnectionString)
             conn.Open()
             Dim cmd As SqlCeCommand = conn.CreateCommand()
@@ -185,9 +188,53 @@ Partial Public Class Form1
 
     '作った行を作った順にアダプター adapter で保存する
     Private Sub cf_save(ByVal adapter As Object, ByVal dt As DataTable)
+        If cf_only Then
+            cf_built = dt
+            Exit Sub
+        End If
         Dim rows(dt.Rows.Count - 1) As DataRow
         dt.Rows.CopyTo(rows, 0)
         adapter.Update(rows)
+    End Sub
+
+    ''' <summary>
+    ''' 一覧の合計（反映と同じ年・上昇率）：build が作る年ごとの行（保存はしない）の額 val_col を全年足して合計金額の欄
+    ''' all_box に、基準年（列 year_col）の額を年間合計の欄 yearall_box（無い時は Nothing）に出して保存する。
+    ''' </summary>
+    Private Sub cf_total(ByVal build As Action, ByVal val_col As String, ByVal all_box As TextBox, Optional ByVal yearall_box As TextBox = Nothing, Optional ByVal year_col As String = "year")
+        cf_begin()
+        cf_only = True
+        Try
+            build()
+        Finally
+            cf_only = False
+        End Try
+        pat_total(all_box, cf_sum(cf_built, val_col))
+        If yearall_box IsNot Nothing Then
+            pat_total(yearall_box, cf_sum(cf_built, val_col, year_col))
+        End If
+    End Sub
+
+    '一覧 dt の列 col の合計（year_col を渡した時は基準年の行だけ）
+    Private Function cf_sum(ByVal dt As DataTable, ByVal col As String, Optional ByVal year_col As String = "") As Double
+        Dim all As Double = 0
+        For Each r As DataRow In dt.Rows
+            If year_col = "" OrElse cf_val(r, year_col) = cf_base Then
+                all = all + cf_val(r, col)
+            End If
+        Next
+        Return all
+    End Function
+
+    ''' <summary>
+    ''' 合計 val（四捨五入）を、欄 box が結び付いている fam_pat_tbl の列に保存し（AllControl_Click と同じく行を読み直して
+    ''' 1列だけ変える）、このパターンの行を読み直して欄に出す。
+    ''' </summary>
+    Private Sub pat_total(ByVal box As TextBox, ByVal val As Double)
+        Dim d As moneyDataSet.fam_pat_tblDataTable = Fam_pat_tblTableAdapter.GetDataBy1(CInt(plan_sel_family_no.Text), CInt(sel_fami_pat_no.Text))
+        d.Rows(0).Item(box.DataBindings("Text").BindingMemberInfo.BindingField) = Math.Round(val, 0, MidpointRounding.AwayFromZero)
+        Fam_pat_tblTableAdapter.Update(d)
+        Fam_pat_tbl_f1TableAdapter.Fill(MoneyDataSet.fam_pat_tbl_f1, CInt(plan_sel_family_no.Text), CInt(sel_fami_pat_no.Text))
     End Sub
 
     '列の数値（空は 0）

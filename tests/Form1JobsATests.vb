@@ -197,7 +197,6 @@ Public Class Form1JobsATests
 
     <Fact>
     Public Sub J15_income_grids_save()
-        Exec("UPDATE fam_pat_tbl SET all_inc_yearall = 500, tax_yearall = 40 WHERE family_no = 1 AND fami_pat_no = 1")
         Dim f = OpenForm1()
         SelectTab(f, f.income_tab)
 
@@ -208,10 +207,6 @@ Public Class Form1JobsATests
         AssertNewRowSaved(f.ano_income_datalist, 2, "65", "ano_imcome_tbl", "start_age")
         AssertNewRowSaved(f.soc_ins_datalist, 1, "60", "soc_ins_tbl", "soc_ins_val")
         AssertNewRowSaved(f.tax_datalist, 1, "40", "tax_tbl", "tax_val")
-
-        '収入を保存すると、各表の年間合計を足して収入の年間合計にする
-        Assert.Equal("540", f.income_tab_yearall.Text)
-        Assert.Equal(540L, Scalar("SELECT disp_inc_yearall FROM fam_pat_tbl WHERE family_no = 1 AND fami_pat_no = 1"))
     End Sub
 
     <Fact>

@@ -51,6 +51,12 @@ Public Class Form1TotalsTests
         Return f
     End Function
 
+    '入力欄を離れた時の検証（Validating、Validated）を起こす
+    Private Shared Sub RaiseValidated(ByVal c As Control)
+        GetType(Control).GetMethod("OnValidating", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, New Object() {New System.ComponentModel.CancelEventArgs})
+        GetType(Control).GetMethod("OnValidated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, New Object() {EventArgs.Empty})
+    End Sub
+
     <Fact>
     Public Sub J24_scenario_durable_goods_leisure_and_house_totals_are_stored_for_all_four()
         '住宅の合計は配偶者が100歳になる年まで
@@ -124,6 +130,93 @@ Public Class Form1TotalsTests
         Assert.Equal(870000, CInt(Pattern("ins_all")))
         Assert.Equal(150000, CInt(Pattern("ins_yearall")))
         Assert.Equal("870000", f.ins_allyear.Text)
+        Assert.Empty(Messages)
+    End Sub
+
+    <Fact>
+    Public Sub J14_financial_asset_and_loan_totals_are_stored()
+        Dim f = OpenForm1()
+        f.main_program_tabcontrol.SelectedTab = f.financial_assets_tab
+        Application.DoEvents()
+        TypeCell(f.financal_asset_datalist, "balance", f.financal_asset_datalist.NewRowIndex, "300")
+        TypeCell(f.financal_asset_datalist, "balance", f.financal_asset_datalist.NewRowIndex, "200")
+        TypeCell(f.loan_datalist, "original_loan", f.loan_datalist.NewRowIndex, "2000")
+        '残高 300＋200、当初借入額 2000
+        Assert.Equal(500, CInt(Pattern("fin_all")))
+        Assert.Equal("500", f.financal_asset_all.Text)
+        Assert.Equal(2000, CInt(Pattern("loan_all")))
+        Assert.Equal("2000", f.loan_allyear_text.Text)
+        Assert.Empty(Messages)
+    End Sub
+
+    <Fact>
+    Public Sub J15_income_totals_follow_the_ages_and_growth_and_add_up_to_the_tab_total()
+        Dim f = OpenForm1()
+        f.main_program_tabcontrol.SelectedTab = f.income_tab
+        Application.DoEvents()
+        Dim g As DataGridView = f.all_income_datalist
+        TypeCell(g, "all_in_fs_no", g.NewRowIndex, "山田 太郎")
+        TypeCell(g, "start_age", 0, "43")
+        TypeCell(g, "end_age", 0, "60")
+        TypeCell(g, "growth_rate", 0, "1")
+        TypeCell(g, "disp_income", 0, "500")
+        g = f.oth_income_datalist
+        TypeCell(g, "oth_in_fs_no", g.NewRowIndex, "山田 太郎")
+        TypeCell(g, "start_age", 0, "65")
+        TypeCell(g, "end_age", 0, "70")
+        TypeCell(g, "disp_income", 0, "30")
+        '本人は基準年2024年に43歳。給与は60歳の2041年まで18年、毎年1％上がる：500×(1.01^18−1)/0.01 = 9807.37
+        '雑所得は65歳の2046年から2051年まで6年で 180、基準年には無い
+        Assert.Equal(9807, CInt(Pattern("all_inc_all")))
+        Assert.Equal(500, CInt(Pattern("all_inc_yearall")))
+        Assert.Equal(180, CInt(Pattern("oth_inc_all")))
+        Assert.Equal(0, CInt(Pattern("oth_inc_yearall")))
+        Assert.Equal(9987, CInt(Pattern("disp_inc_all")))
+        Assert.Equal(500, CInt(Pattern("disp_inc_yearall")))
+        Assert.Equal("9987", f.income_tab_allyear.Text)
+        Assert.Empty(Messages)
+    End Sub
+
+    <Fact>
+    Public Sub J16_living_expense_totals_are_stored()
+        Dim f = OpenForm1()
+        f.main_program_tabcontrol.SelectedTab = f.pay_tab
+        Application.DoEvents()
+        For Each b As Object() In {New Object() {f.Food_budgetTextBox, "6"}, New Object() {f.Utilities_costTextBox, "3"}, New Object() {f.Line_news_costTextBox, "2"}}
+            b(0).Focus()
+            b(0).Text = b(1)
+            RaiseValidated(b(0))
+        Next
+        '年間合計 6＋3＋2 = 11、合計金額は基準年2024年から本人が100歳の2081年まで58年で 638
+        Assert.Equal(11, CInt(Pattern("payment_all")))
+        Assert.Equal(638, CInt(Pattern("payment_alls")))
+        Assert.Equal("11", f.payment_allyear.Text)
+        Assert.Equal("638", f.payment_year_all.Text)
+        Assert.Empty(Messages)
+    End Sub
+
+    <Fact>
+    Public Sub J17_life_event_totals_are_stored()
+        Dim f = OpenForm1()
+        f.main_program_tabcontrol.SelectedTab = f.future_lifeeve_tab
+        Application.DoEvents()
+        TypeCell(f.house_datalist, "house_val", f.house_datalist.NewRowIndex, "120")
+        TypeCell(f.durable_goods_datalist, "buy_budget", f.durable_goods_datalist.NewRowIndex, "20")
+        TypeCell(f.durable_goods_datalist, "buy_sche_time", 0, "2")
+        Dim g As DataGridView = f.leisure_datalist
+        TypeCell(g, "buy_budget", g.NewRowIndex, "30")
+        TypeCell(g, "cons_timing", 0, "5")
+        TypeCell(g, "cons_endage", 0, "60")
+        TypeCell(g, "buy_sche_time", 0, "1")
+        TypeCell(f.second_life_datalist, "add_liv_cost", f.second_life_datalist.NewRowIndex, "10")
+        TypeCell(f.second_life_datalist, "yutori_start_age", 0, "65")
+        '住居費 120 を2024年から本人が100歳の2081年まで58年で 6960。耐久消費財は2年後に1回 20。
+        'レジャーは1年後の2025年から5年ごとに本人60歳の2041年まで4回で 120。セカンドライフは65歳の2046年から36年で 360
+        Assert.Equal(6960, CInt(Pattern("housing_all")))
+        Assert.Equal(20, CInt(Pattern("durable_goods_all")))
+        Assert.Equal(120, CInt(Pattern("lesure_all")))
+        Assert.Equal(360, CInt(Pattern("second_life_all")))
+        Assert.Equal("360", f.second_life_all.Text)
         Assert.Empty(Messages)
     End Sub
 
