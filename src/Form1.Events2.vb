@@ -1382,12 +1382,8 @@ Partial Public Class Form1
         Me.EmeloantblBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
         Me.Eme_loan_tblTableAdapter.Fill(Me.MoneyDataSet.eme_loan_tbl, CInt(plan_sel_family_no.Text), CInt(sel_fami_pat_no.Text))
-        'ローン合計：当初借入額の合計
-        Dim loan_all As Double
-        For Each r As DataRow In Me.MoneyDataSet.eme_loan_tbl.Rows
-            loan_all += cf_val(r, "original_loan")
-        Next
-        eme_total_up(eme_loan_text, loan_all)
+        'ローン合計は当初借入額の合計
+        pat_total(eme_loan_text, cf_sum(Me.MoneyDataSet.eme_loan_tbl, "original_loan"))
     End Sub
 
 #End Region
@@ -1744,20 +1740,11 @@ Partial Public Class Form1
                 If kv.Key = cf_base Then year += kv.Value
             Next
         Next
-        eme_total_up(all_box, all)
-        eme_total_up(year_box, year)
+        pat_total(all_box, all)
+        pat_total(year_box, year)
         cals.plan_sel_family_no = plan_sel_family_no
         cals.sel_fami_pat_no = sel_fami_pat_no
         cals.eme_inc_cals(Me)
-    End Sub
-
-    'もしもの時の合計 val（四捨五入）を、欄 box が結び付いたパターンの列に保存し（AllControl_Click と同じく行を読み直して
-    '1列だけ変える）、パターンの行を読み直して欄に出す
-    Private Sub eme_total_up(ByVal box As TextBox, ByVal val As Double)
-        Dim d As moneyDataSet.fam_pat_tblDataTable = Fam_pat_tblTableAdapter.GetDataBy1(CInt(plan_sel_family_no.Text), CInt(sel_fami_pat_no.Text))
-        d.Rows(0).Item(box.DataBindings("Text").BindingMemberInfo.BindingField) = Math.Round(val, 0, MidpointRounding.AwayFromZero)
-        Fam_pat_tblTableAdapter.Update(d)
-        Fam_pat_tbl_f1TableAdapter.Fill(MoneyDataSet.fam_pat_tbl_f1, CInt(plan_sel_family_no.Text), CInt(sel_fami_pat_no.Text))
     End Sub
 
 #Region "future_income_datalist"
