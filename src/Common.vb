@@ -135,28 +135,39 @@ Public Class Common
 #End Region
 
 #Region "パターンの削除・複製"
-    'パターン pat_no の行をすべての計画テーブルから削除する
+    'パターン pat_no の行をすべての計画テーブルから削除し、使われていない枠の行（money.sql の pat_slot）を書く
     Public Sub patDel(ByVal path As String, ByVal family_no As Integer, ByVal pat_no As Integer)
         Using conn As New SqlCeConnection("Data Source=|DataDirectory|" & path)
             conn.Open()
             Dim tran As SqlCeTransaction = conn.BeginTransaction()
-            For Each tbl As String In planTables
-                Dim cmd As SqlCeCommand = conn.CreateCommand()
-                cmd.Transaction = tran
-                cmd.CommandText = "DELETE FROM [" & tbl & "] WHERE family_no = @family_no AND fami_pat_no = @fami_pat_no"
-                cmd.Parameters.AddWithValue("@family_no", family_no)
-                cmd.Parameters.AddWithValue("@fami_pat_no", pat_no)
-                cmd.ExecuteNonQuery()
-            Next
+            DeleteRows(conn, tran, family_no, pat_no)
+            Dim cmd As SqlCeCommand = conn.CreateCommand()
+            cmd.Transaction = tran
+            cmd.CommandText = "INSERT INTO pat_slot (family_no, fami_pat_no) VALUES (@family_no, @fami_pat_no)"
+            cmd.Parameters.AddWithValue("@family_no", family_no)
+            cmd.Parameters.AddWithValue("@fami_pat_no", pat_no)
+            cmd.ExecuteNonQuery()
             tran.Commit()
         End Using
     End Sub
 
-    'パターン pat_no の行をすべての計画テーブルでパターン pat_no + 1 として複製する
+    Private Sub DeleteRows(ByVal conn As SqlCeConnection, ByVal tran As SqlCeTransaction, ByVal family_no As Integer, ByVal pat_no As Integer)
+        For Each tbl As String In planTables
+            Dim cmd As SqlCeCommand = conn.CreateCommand()
+            cmd.Transaction = tran
+            cmd.CommandText = "DELETE FROM [" & tbl & "] WHERE family_no = @family_no AND fami_pat_no = @fami_pat_no"
+            cmd.Parameters.AddWithValue("@family_no", family_no)
+            cmd.Parameters.AddWithValue("@fami_pat_no", pat_no)
+            cmd.ExecuteNonQuery()
+        Next
+    End Sub
+
+    'パターン pat_no + 1 の行を消し、パターン pat_no の行をすべての計画テーブルでパターン pat_no + 1 として複製する
     Public Sub patCopy(ByVal family_no As Integer, ByVal pat_no As Integer)
         Using conn As New SqlCeConnection("Data Source=|DataDirectory|" & dbFile)
             conn.Open()
             Dim tran As SqlCeTransaction = conn.BeginTransaction()
+            DeleteRows(conn, tran, family_no, pat_no + 1)
             For Each tbl As String In planTables
                 Dim cmd As SqlCeCommand = conn.CreateCommand()
                 cmd.Transaction = tran

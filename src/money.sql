@@ -1832,12 +1832,12 @@ INSERT INTO earnings_rate_tbl (birth_start, birth_end, earnings_rate1, earnings_
 INSERT INTO family_tbl (family_no, main_name, main_kana, closing_month, ckbox) VALUES
     (1, '山田 太郎', 'ヤマダ タロウ', 3, 0);
 
-INSERT INTO fam_pat_tbl (family_no, fami_pat_no, pat_name, base_date, update_date, insert_date, closing_month) VALUES
-    (1, 1, 'パターン1', '2024/04/01', '2024/04/01', '2024/04/01', '3'),
-    (1, 2, NULL, NULL, NULL, NULL, NULL),
-    (1, 3, NULL, NULL, NULL, NULL, NULL),
-    (1, 4, NULL, NULL, NULL, NULL, NULL),
-    (1, 5, NULL, NULL, NULL, NULL, NULL);
+-- the rows every pattern slot carries, as an unused slot has them (no name, no dates): inserting
+-- (family_no, fami_pat_no) into pat_slot writes them. The five slots below are made so, and Common.patDel
+-- writes them again for a deleted slot.
+CREATE VIEW pat_slot AS SELECT family_no, fami_pat_no FROM fam_pat_tbl;
+CREATE TRIGGER pat_slot_insert INSTEAD OF INSERT ON pat_slot BEGIN
+INSERT INTO fam_pat_tbl (family_no, fami_pat_no) VALUES (NEW.family_no, NEW.fami_pat_no);
 
 UPDATE fam_pat_tbl SET
     all_income = 0,
@@ -1925,33 +1925,14 @@ UPDATE fam_pat_tbl SET
     child_edu_chk = 0,
     second_life_f_all = 0,
     cash_move_r_all = 0
-WHERE family_no = 1;
-
-INSERT INTO fam_stru_tbl (family_no, fami_pat_no, fam_stru_no, fam_name, relation_mno, fam_birthday, fam_job, sex_mno, age) VALUES
-    (1, 1, 1, '山田 太郎', '本人', '1980/05/10', '会社員', '男', 43);
+WHERE family_no = NEW.family_no AND fami_pat_no = NEW.fami_pat_no;
 
 -- four emergency scenarios per pattern
 INSERT INTO emergency_pat_tbl (family_no, fami_pat_no, emergency_pat_no, emergency_patern) VALUES
-    (1, 1, 1, '本人万が一'),
-    (1, 1, 2, '配偶者万が一'),
-    (1, 1, 3, '本人就労不能'),
-    (1, 1, 4, '配偶者就労不能'),
-    (1, 2, 1, '本人万が一'),
-    (1, 2, 2, '配偶者万が一'),
-    (1, 2, 3, '本人就労不能'),
-    (1, 2, 4, '配偶者就労不能'),
-    (1, 3, 1, '本人万が一'),
-    (1, 3, 2, '配偶者万が一'),
-    (1, 3, 3, '本人就労不能'),
-    (1, 3, 4, '配偶者就労不能'),
-    (1, 4, 1, '本人万が一'),
-    (1, 4, 2, '配偶者万が一'),
-    (1, 4, 3, '本人就労不能'),
-    (1, 4, 4, '配偶者就労不能'),
-    (1, 5, 1, '本人万が一'),
-    (1, 5, 2, '配偶者万が一'),
-    (1, 5, 3, '本人就労不能'),
-    (1, 5, 4, '配偶者就労不能');
+    (NEW.family_no, NEW.fami_pat_no, 1, '本人万が一'),
+    (NEW.family_no, NEW.fami_pat_no, 2, '配偶者万が一'),
+    (NEW.family_no, NEW.fami_pat_no, 3, '本人就労不能'),
+    (NEW.family_no, NEW.fami_pat_no, 4, '配偶者就労不能');
 
 UPDATE emergency_pat_tbl SET
     durable_goods_val = 0,
@@ -1972,99 +1953,52 @@ UPDATE emergency_pat_tbl SET
     leisure_chk = 0,
     second_life_chk = 0,
     child_edu_chk = 0
-WHERE family_no = 1;
+WHERE family_no = NEW.family_no AND fami_pat_no = NEW.fami_pat_no;
 
 INSERT INTO arrd_found_tbl (family_no, fami_pat_no, emergency_pat_no, death_arr_fund_val, care_u65_val, care_o65_val, care_val1, care_val2) VALUES
-    (1, 1, 1, 0, 0, 0, 0, 0),
-    (1, 1, 2, 0, 0, 0, 0, 0),
-    (1, 1, 3, 0, 0, 0, 0, 0),
-    (1, 1, 4, 0, 0, 0, 0, 0),
-    (1, 2, 1, 0, 0, 0, 0, 0),
-    (1, 2, 2, 0, 0, 0, 0, 0),
-    (1, 2, 3, 0, 0, 0, 0, 0),
-    (1, 2, 4, 0, 0, 0, 0, 0),
-    (1, 3, 1, 0, 0, 0, 0, 0),
-    (1, 3, 2, 0, 0, 0, 0, 0),
-    (1, 3, 3, 0, 0, 0, 0, 0),
-    (1, 3, 4, 0, 0, 0, 0, 0),
-    (1, 4, 1, 0, 0, 0, 0, 0),
-    (1, 4, 2, 0, 0, 0, 0, 0),
-    (1, 4, 3, 0, 0, 0, 0, 0),
-    (1, 4, 4, 0, 0, 0, 0, 0),
-    (1, 5, 1, 0, 0, 0, 0, 0),
-    (1, 5, 2, 0, 0, 0, 0, 0),
-    (1, 5, 3, 0, 0, 0, 0, 0),
-    (1, 5, 4, 0, 0, 0, 0, 0);
+    (NEW.family_no, NEW.fami_pat_no, 1, 0, 0, 0, 0, 0),
+    (NEW.family_no, NEW.fami_pat_no, 2, 0, 0, 0, 0, 0),
+    (NEW.family_no, NEW.fami_pat_no, 3, 0, 0, 0, 0, 0),
+    (NEW.family_no, NEW.fami_pat_no, 4, 0, 0, 0, 0, 0);
 
 -- company benefits (企業手当て) of the client (1) and the spouse (2) in each pattern
 INSERT INTO bus_bene_tbl (family_no, fami_pat_no, bus_bene_no, death_retire_20, death_retire_30, death_retire_40, death_retire_50, bedrid_yea_val, bedrid_bene_year) VALUES
-    (1, 1, 1, 0, 0, 0, 0, 0, 0),
-    (1, 1, 2, 0, 0, 0, 0, 0, 0),
-    (1, 2, 1, 0, 0, 0, 0, 0, 0),
-    (1, 2, 2, 0, 0, 0, 0, 0, 0),
-    (1, 3, 1, 0, 0, 0, 0, 0, 0),
-    (1, 3, 2, 0, 0, 0, 0, 0, 0),
-    (1, 4, 1, 0, 0, 0, 0, 0, 0),
-    (1, 4, 2, 0, 0, 0, 0, 0, 0),
-    (1, 5, 1, 0, 0, 0, 0, 0, 0),
-    (1, 5, 2, 0, 0, 0, 0, 0, 0);
+    (NEW.family_no, NEW.fami_pat_no, 1, 0, 0, 0, 0, 0, 0),
+    (NEW.family_no, NEW.fami_pat_no, 2, 0, 0, 0, 0, 0, 0);
 
 -- growth rates (percent) per pattern
 INSERT INTO increase_budget_pay_tbl (family_no, fami_pat_no, payment_up_per, housing_up_per, education_up_per, durable_goods_ip_per, leisure_up_per, detha_arrd_up_per, disp_up_per) VALUES
-    (1, 1, 0, 0, 0, 0, 0, 0, 0),
-    (1, 2, 0, 0, 0, 0, 0, 0, 0),
-    (1, 3, 0, 0, 0, 0, 0, 0, 0),
-    (1, 4, 0, 0, 0, 0, 0, 0, 0),
-    (1, 5, 0, 0, 0, 0, 0, 0, 0);
+    (NEW.family_no, NEW.fami_pat_no, 0, 0, 0, 0, 0, 0, 0);
 
 INSERT INTO increase_budget_in_tbl (family_no, fami_pat_no, tmp_inc_up_per, re_interd_up_per, ano_inc_up_per, oth_inc_up_per1, oth_inc_up_per2, oth_inc_up_per3) VALUES
-    (1, 1, 0, 0, 0, 0, 0, 0),
-    (1, 2, 0, 0, 0, 0, 0, 0),
-    (1, 3, 0, 0, 0, 0, 0, 0),
-    (1, 4, 0, 0, 0, 0, 0, 0),
-    (1, 5, 0, 0, 0, 0, 0, 0);
+    (NEW.family_no, NEW.fami_pat_no, 0, 0, 0, 0, 0, 0);
 
 INSERT INTO increase_budget_dep_tbl (family_no, fami_pat_no, deposi_up_per1, deposi_up_per2, deposi_up_per3, eme_deposi_up_per1, eme_deposi_up_per2, eme_deposi_up_per3, dis_deposi_up_per1, dis_deposi_up_per2, dis_deposi_up_per3) VALUES
-    (1, 1, 0, 0, 0, 0, 0, 0, 0, 0, 0),
-    (1, 2, 0, 0, 0, 0, 0, 0, 0, 0, 0),
-    (1, 3, 0, 0, 0, 0, 0, 0, 0, 0, 0),
-    (1, 4, 0, 0, 0, 0, 0, 0, 0, 0, 0),
-    (1, 5, 0, 0, 0, 0, 0, 0, 0, 0, 0);
+    (NEW.family_no, NEW.fami_pat_no, 0, 0, 0, 0, 0, 0, 0, 0, 0);
 
 -- the living expenses of each pattern (支出 tab), one row its text boxes are bound to
 INSERT INTO payment_tbl (family_no, fami_pat_no, payment_no, food_budget, utilities_cost, line_news_cost, conv_goods_cost, medical_cost, unexplained_cost) VALUES
-    (1, 1, 1, 0, 0, 0, 0, 0, 0),
-    (1, 2, 1, 0, 0, 0, 0, 0, 0),
-    (1, 3, 1, 0, 0, 0, 0, 0, 0),
-    (1, 4, 1, 0, 0, 0, 0, 0, 0),
-    (1, 5, 1, 0, 0, 0, 0, 0, 0);
+    (NEW.family_no, NEW.fami_pat_no, 1, 0, 0, 0, 0, 0, 0);
 
 -- future income item 6 and future spending item 3, which the fund transfer and the education total update
 INSERT INTO future_inc_tbl (family_no, fami_pat_no, future_inc_no, future_inc_name, future_inc_val) VALUES
-    (1, 1, 6, '資産が働く＜利子・配当・不動産所得＞', 0),
-    (1, 2, 6, '資産が働く＜利子・配当・不動産所得＞', 0),
-    (1, 3, 6, '資産が働く＜利子・配当・不動産所得＞', 0),
-    (1, 4, 6, '資産が働く＜利子・配当・不動産所得＞', 0),
-    (1, 5, 6, '資産が働く＜利子・配当・不動産所得＞', 0);
+    (NEW.family_no, NEW.fami_pat_no, 6, '資産が働く＜利子・配当・不動産所得＞', 0);
 
 INSERT INTO future_pay_tbl (family_no, fami_pat_no, future_pay_no, future_pay_name, future_pay_val) VALUES
-    (1, 1, 3, 'お子様の教育', 0),
-    (1, 2, 3, 'お子様の教育', 0),
-    (1, 3, 3, 'お子様の教育', 0),
-    (1, 4, 3, 'お子様の教育', 0),
-    (1, 5, 3, 'お子様の教育', 0);
+    (NEW.family_no, NEW.fami_pat_no, 3, 'お子様の教育', 0);
 
 -- the public pension calculation (Form4) of the client (1) and the spouse (2) in each pattern
 INSERT INTO pension_cal_tbl (family_no, fami_pat_no, fs_type_no, pre_mon_base_val, join_able_year, all_premium_mon, half_premium_mon, zero_premium_mon, qua_premium_mon, thqua_premium_mon, base_pension, employ_pension) VALUES
-    (1, 1, '1', 780900, 40, 0, 0, 0, 0, 0, 0, 0),
-    (1, 1, '2', 780900, 40, 0, 0, 0, 0, 0, 0, 0),
-    (1, 2, '1', 780900, 40, 0, 0, 0, 0, 0, 0, 0),
-    (1, 2, '2', 780900, 40, 0, 0, 0, 0, 0, 0, 0),
-    (1, 3, '1', 780900, 40, 0, 0, 0, 0, 0, 0, 0),
-    (1, 3, '2', 780900, 40, 0, 0, 0, 0, 0, 0, 0),
-    (1, 4, '1', 780900, 40, 0, 0, 0, 0, 0, 0, 0),
-    (1, 4, '2', 780900, 40, 0, 0, 0, 0, 0, 0, 0),
-    (1, 5, '1', 780900, 40, 0, 0, 0, 0, 0, 0, 0),
-    (1, 5, '2', 780900, 40, 0, 0, 0, 0, 0, 0, 0);
+    (NEW.family_no, NEW.fami_pat_no, '1', 780900, 40, 0, 0, 0, 0, 0, 0, 0),
+    (NEW.family_no, NEW.fami_pat_no, '2', 780900, 40, 0, 0, 0, 0, 0, 0, 0);
+END;
+
+INSERT INTO pat_slot (family_no, fami_pat_no) VALUES (1, 1), (1, 2), (1, 3), (1, 4), (1, 5);
+
+UPDATE fam_pat_tbl SET pat_name = 'パターン1', base_date = '2024/04/01', update_date = '2024/04/01', insert_date = '2024/04/01', closing_month = '3'
+WHERE family_no = 1 AND fami_pat_no = 1;
+
+INSERT INTO fam_stru_tbl (family_no, fami_pat_no, fam_stru_no, fam_name, relation_mno, fam_birthday, fam_job, sex_mno, age) VALUES
+    (1, 1, 1, '山田 太郎', '本人', '1980/05/10', '会社員', '男', 43);
 
 COMMIT;

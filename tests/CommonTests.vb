@@ -63,7 +63,7 @@ Public Class CommonTests
     Public Sub patCopy_and_patDel_touch_only_that_pattern_in_every_plan_table()
         Form2Tests.Exec("INSERT INTO loan_tbl (family_no, fami_pat_no, loan_no, loan_mno) VALUES (1, 1, 1, 'A銀行'), (1, 3, 1, 'C銀行'), (2, 1, 1, 'B銀行')")
         Form2Tests.Exec("INSERT INTO houseyear_tbl (family_no, fami_pat_no) VALUES (1, 1), (1, 1)")
-        Dim tables As String() = {"fam_pat_tbl", "fam_stru_tbl", "emergency_pat_tbl", "arrd_found_tbl", "increase_budget_pay_tbl", "pension_cal_tbl", "loan_tbl", "houseyear_tbl"}
+        Dim tables As String() = {"fam_pat_tbl", "fam_stru_tbl", "emergency_pat_tbl", "arrd_found_tbl", "increase_budget_pay_tbl", "pension_cal_tbl", "surpen_fai_tbl", "loan_tbl", "houseyear_tbl"}
 
         '複製ボタンと同じ：枠2を消して、枠1を枠2へ
         obj.patDel("\money.sdf", 1, 2)
@@ -71,8 +71,9 @@ Public Class CommonTests
         Assert.Equal(tables.Select(Function(t) Count(t, 1, 1)), tables.Select(Function(t) Count(t, 1, 2)))
         Assert.Equal("A銀行", Form2Tests.Scalar("SELECT loan_mno FROM loan_tbl WHERE family_no = 1 AND fami_pat_no = 2"))
 
+        '消した枠は、使われていない枠（5）と同じ行になる
         obj.patDel("\money.sdf", 1, 1)
-        Assert.All(tables, Sub(t) Assert.Equal(0, Count(t, 1, 1)))
+        Assert.Equal(tables.Select(Function(t) Count(t, 1, 5)), tables.Select(Function(t) Count(t, 1, 1)))
         '他のパターン・他の家族の行はそのまま
         Assert.Equal(2, Count("houseyear_tbl", 1, 2))
         Assert.Equal(1, Count("loan_tbl", 1, 3))
@@ -99,7 +100,7 @@ Public Class CommonTests
         obj.dataReads(back, False, "1")
 
         Assert.Equal("山田 太郎", Form2Tests.Scalar("SELECT main_name FROM family_tbl WHERE family_no = 2"))
-        Dim tables As String() = {"fam_pat_tbl", "fam_stru_tbl", "emergency_pat_tbl", "arrd_found_tbl", "increase_budget_pay_tbl", "pension_cal_tbl", "loan_tbl"}
+        Dim tables As String() = {"fam_pat_tbl", "fam_stru_tbl", "emergency_pat_tbl", "arrd_found_tbl", "increase_budget_pay_tbl", "pension_cal_tbl", "surpen_fai_tbl", "loan_tbl"}
         Assert.Equal(tables.Select(Function(t) Count(t, 1)), tables.Select(Function(t) Count(t, 2)))
         Assert.Equal("A銀行", Form2Tests.Scalar("SELECT loan_mno FROM loan_tbl WHERE family_no = 2 AND fami_pat_no = 2"))
         Assert.False(File.Exists(back))

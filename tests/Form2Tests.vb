@@ -155,7 +155,7 @@ Public Class Form2Tests
     End Sub
 
     <Fact>
-    Public Sub J5_delete_asks_first_and_removes_the_pattern()
+    Public Sub J5_delete_asks_first_and_leaves_an_empty_slot_that_can_be_named_and_edited()
         Dim f As Form2 = Start()
 
         Answer = DialogResult.No
@@ -165,9 +165,24 @@ Public Class Form2Tests
         Answer = DialogResult.Yes
         f.del_btn1.PerformClick()
         Assert.Equal(0, Count("fam_stru_tbl WHERE family_no = 1 AND fami_pat_no = 1"))
-        Assert.Equal(0, Count("fam_pat_tbl WHERE family_no = 1 AND fami_pat_no = 1"))
         Assert.Equal("", f.pat_sel_pat_name_text1.Text)
         Assert.All(Messages, Sub(m) Assert.Contains("パターンデータを削除していいですか。", m))
+
+        '消した枠に名前と基準日を入れ直して、編集で開く
+        Type(f, f.pat_sel_pat_name_text1, "新プラン", f.pat_sel_base_date_text1)
+        Type(f, f.pat_sel_base_date_text1, "20250401", f.pat_sel_pat_detail_text1)
+        Dim opened As String = Nothing
+        WhenShown(Function(x) TypeOf x Is Form1,
+                  Sub(x)
+                      Dim f1 As Form1 = DirectCast(x, Form1)
+                      opened = f1.plan_sel_family_no.Text & "-" & f1.sel_fami_pat_no.Text
+                      f1.back_menu_btn.PerformClick()
+                  End Sub)
+        f.up_btn1.PerformClick()
+
+        Assert.Equal("1-1", opened)
+        Assert.Equal("新プラン", Scalar("SELECT pat_name FROM fam_pat_tbl WHERE family_no = 1 AND fami_pat_no = 1"))
+        Assert.Equal("2025/04/01", Scalar("SELECT base_date FROM fam_pat_tbl WHERE family_no = 1 AND fami_pat_no = 1"))
     End Sub
 
     <Fact>
