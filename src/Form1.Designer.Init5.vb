@@ -208,10 +208,10 @@ Partial Class Form1
         '
         'retirement2_btn
         '
-        Me.retirement2_btn.Location = New System.Drawing.Point(193, 18)
+        Me.retirement2_btn.Location = New System.Drawing.Point(77, 169)
         Me.retirement2_btn.Name = "retirement2_btn"
         Me.retirement2_btn.Size = New System.Drawing.Size(122, 23)
-        Me.retirement2_btn.TabIndex = 2
+        Me.retirement2_btn.TabIndex = 3
         Me.retirement2_btn.Text = "年金計算（配偶者）"
         Me.retirement2_btn.UseVisualStyleBackColor = True
         '
@@ -221,11 +221,11 @@ Partial Class Form1
         Me.surpen_fai_datalist2.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.surpen_fai_datalist2.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.surpenfai_fsno_colum2, Me.surpenfai_monaveearn_colum2, Me.surpenfai_inspensionage_colum2, Me.DataGridViewTextBoxColumn13, Me.DataGridViewTextBoxColumn14, Me.surpenfai_taxable_colum2, Me.DataGridViewTextBoxColumn29, Me.surpenfai_family_no_colum2, Me.surpenfai_fami_pat_no_colum2, Me.surpenfai_surpen_fai_no_colum2, Me.IdDataGridViewTextBoxColumn4})
         Me.surpen_fai_datalist2.DataSource = Me.Surpenfaitbl1BindingSource
-        Me.surpen_fai_datalist2.Location = New System.Drawing.Point(6, 45)
+        Me.surpen_fai_datalist2.Location = New System.Drawing.Point(6, 194)
         Me.surpen_fai_datalist2.Name = "surpen_fai_datalist2"
         Me.surpen_fai_datalist2.RowTemplate.Height = 21
-        Me.surpen_fai_datalist2.Size = New System.Drawing.Size(963, 130)
-        Me.surpen_fai_datalist2.TabIndex = 3
+        Me.surpen_fai_datalist2.Size = New System.Drawing.Size(963, 120)
+        Me.surpen_fai_datalist2.TabIndex = 4
         '
         'surpenfai_fsno_colum2
         '
@@ -313,11 +313,11 @@ Partial Class Form1
         Me.surpen_fai_datalist1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.surpen_fai_datalist1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.surpenfai_fsno_colum1, Me.surpenfai_monaveearn_colum1, Me.surpenfai_inspension_colum1, Me.mon_ave_earn2, Me.ins_pension_age2, Me.surpenfai_taxable_colum1, Me.DataGridViewTextBoxColumn28, Me.surpenfai_family_no_colum1, Me.surpenfai_fami_pat_no_colum1, Me.surpenfai_surpen_fai_no_colum1, Me.IdDataGridViewTextBoxColumn5})
         Me.surpen_fai_datalist1.DataSource = Me.SurpenfaitblBindingSource
-        Me.surpen_fai_datalist1.Location = New System.Drawing.Point(6, 179)
+        Me.surpen_fai_datalist1.Location = New System.Drawing.Point(6, 45)
         Me.surpen_fai_datalist1.Name = "surpen_fai_datalist1"
         Me.surpen_fai_datalist1.RowTemplate.Height = 21
-        Me.surpen_fai_datalist1.Size = New System.Drawing.Size(963, 130)
-        Me.surpen_fai_datalist1.TabIndex = 4
+        Me.surpen_fai_datalist1.Size = New System.Drawing.Size(963, 120)
+        Me.surpen_fai_datalist1.TabIndex = 2
         '
         'surpenfai_fsno_colum1
         '

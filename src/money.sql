@@ -1991,6 +1991,11 @@ INSERT INTO future_pay_tbl (family_no, fami_pat_no, future_pay_no, future_pay_na
 INSERT INTO pension_cal_tbl (family_no, fami_pat_no, fs_type_no, pre_mon_base_val, join_able_year, all_premium_mon, half_premium_mon, zero_premium_mon, qua_premium_mon, thqua_premium_mon, base_pension, employ_pension) VALUES
     (NEW.family_no, NEW.fami_pat_no, '1', 780900, 40, 0, 0, 0, 0, 0, 0, 0),
     (NEW.family_no, NEW.fami_pat_no, '2', 780900, 40, 0, 0, 0, 0, 0, 0, 0);
+
+-- the survivors' and disability pension inputs (もしもの時) of the client (1) and the spouse (2) in each pattern
+INSERT INTO surpen_fai_tbl (family_no, fami_pat_no, surpen_fai_no, taxable) VALUES
+    (NEW.family_no, NEW.fami_pat_no, 1, 'いいえ'),
+    (NEW.family_no, NEW.fami_pat_no, 2, 'いいえ');
 END;
 
 INSERT INTO pat_slot (family_no, fami_pat_no) VALUES (1, 1), (1, 2), (1, 3), (1, 4), (1, 5);

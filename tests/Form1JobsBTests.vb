@@ -151,8 +151,8 @@ Public Class Form1JobsBTests
 
         SelectTab(f, f.emergency_tab)
         '障害＆遺族厚生年金：本人（1）と配偶者（2）
-        TypeCell(f.surpen_fai_datalist1, "mon_ave_earn", f.surpen_fai_datalist1.NewRowIndex, "300000")
-        TypeCell(f.surpen_fai_datalist2, "mon_ave_earn", f.surpen_fai_datalist2.NewRowIndex, "200000")
+        TypeCell(f.surpen_fai_datalist1, "mon_ave_earn", 0, "300000")
+        TypeCell(f.surpen_fai_datalist2, "mon_ave_earn", 0, "200000")
         Assert.Equal(300000, CInt(Scalar("SELECT mon_ave_earn FROM surpen_fai_tbl WHERE family_no = 1 AND fami_pat_no = 1 AND surpen_fai_no = 1")))
         Assert.Equal(200000, CInt(Scalar("SELECT mon_ave_earn FROM surpen_fai_tbl WHERE family_no = 1 AND fami_pat_no = 1 AND surpen_fai_no = 2")))
         Assert.Equal(1, f.surpen_fai_datalist1.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))

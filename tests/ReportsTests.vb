@@ -7,7 +7,7 @@ Imports App = MONEY_BALANCE_PLANNING.My
 ''' J31〜J35: Form1 の出力ボタンは report\ のテンプレートに家族の数字を書き、output\ に保存して Excel で見せる。
 ''' 教育費参考資料のボタンは report\ の PDF を開く。
 ''' 家族1・パターン1 に配偶者と、反映が書く年ごとの行（本人の給与 2024 年 500 から毎年 10 ずつ、生活費 300）、
-''' 金融資産①800（複利 1%）、遺族年金の入力を入れて使う。
+''' 金融資産①800（複利 1%）を入れて使う。もしもの時（遺族・障害年金）には何も入れない。
 ''' </summary>
 Public Class ReportsTests
     Implements IDisposable
@@ -21,7 +21,6 @@ Public Class ReportsTests
         Exec("INSERT INTO fam_stru_tbl (family_no, fami_pat_no, fam_stru_no, fam_name, relation_mno, fam_birthday, fam_job, sex_mno, age) VALUES (1, 1, 2, '山田 花子', '配偶者', '1982/08/01', '会社員', '女', 41)")
         Exec("INSERT INTO fin_asset_tbl (family_no, fami_pat_no, fin_asset_no, product_name, balance, cf_assign_no) VALUES (1, 1, 1, '普通預金', 800, '①')")
         Exec("INSERT INTO all_income_tbl (family_no, fami_pat_no, all_income_no, all_in_type_no, growth_rate) VALUES (1, 1, 1, '本人給与・事業収入(1)', 2)")
-        Exec("INSERT INTO surpen_fai_tbl (family_no, fami_pat_no, surpen_fai_no, surpen_fai_fs_no, mon_ave_earn, ins_pension_age, mon_ave_earn2, ins_pension_age2, taxable) VALUES (1, 1, 1, '1', 30, 20, 35, 5, 'いいえ'), (1, 1, 2, '2', 25, 18, 28, 3, 'いいえ')")
         Exec("UPDATE increase_budget_dep_tbl SET deposi_up_per1 = 1 WHERE family_no = 1 AND fami_pat_no = 1")
         For y As Integer = 2024 To 2040
             Exec("INSERT INTO all_incomeyear_tbl (family_no, fami_pat_no, all_incomeno, all_in_type_no, all_ins_fs_no, [year], [values]) VALUES (1, 1, 1, '本人給与・事業収入(1)', '1', " & y & ", " & (500 + (y - 2024) * 10) & ")")
@@ -141,6 +140,19 @@ Public Class ReportsTests
         Assert.Equal("200", Cell(doc, 1, 40, 6))   '年間収支
         Assert.Equal("9860", Cell(doc, 1, 24, 6))  '残り期間の収入 500 + 510 + … + 660
         Assert.False(File.Exists(Path.Combine(AppPath, "output", "cash_flow.xls")))
+    End Sub
+
+    <Fact>
+    Public Sub SavingGraph_on_the_client_emergency_tab_fills_its_book_with_nothing_entered_under_moshimo()
+        'もしもの時の年金の行は、何も入れなくても枠にある（money.sql）
+        Dim f = OpenForm1()
+        f.main_program_tabcontrol.SelectedTab = f.maineme_future_lifeeve_tab
+        Application.DoEvents()
+        f.saving_graph_btn.PerformClick()
+
+        Dim doc = Book("saving_graph_s1.xls")
+        Assert.Equal("パターン1 パターン（本人が万が一プラン）", Cell(doc, 1, 2, 1))
+        Assert.Empty(Application.OpenForms.OfType(Of prog)())   '進捗の画面は閉じている
     End Sub
 
     <Fact>
