@@ -3793,6 +3793,7 @@ Partial Class Form1
         Me.closing_month.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Fampattblf1BindingSource, "closing_month", True))
         Me.closing_month.Location = New System.Drawing.Point(180, 66)
         Me.closing_month.Name = "closing_month"
+        Me.closing_month.ReadOnly = True
         Me.closing_month.Size = New System.Drawing.Size(40, 19)
         Me.closing_month.TabIndex = 3
         '

@@ -180,6 +180,17 @@ Partial Public Class Form1
         cf_total(AddressOf cf_payment, "values", payment_year_all, payment_allyear)
     End Sub
 
+    Private Sub Unexplained_costTextBox_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Unexplained_costTextBox.Validating
+        obj.NumCkTxn(sender, e)
+    End Sub
+
+    Private Sub Unexplained_costTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Unexplained_costTextBox.Validated
+        Me.Validate()
+        Me.PaymenttblBindingSource.EndEdit()
+        Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
+        cf_total(AddressOf cf_payment, "values", payment_year_all, payment_allyear)
+    End Sub
+
 #End Region
 
 #Region "基準日"

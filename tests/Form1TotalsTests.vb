@@ -182,7 +182,7 @@ Public Class Form1TotalsTests
         Dim f = OpenForm1()
         f.main_program_tabcontrol.SelectedTab = f.pay_tab
         Application.DoEvents()
-        For Each b As Object() In {New Object() {f.Food_budgetTextBox, "6"}, New Object() {f.Utilities_costTextBox, "3"}, New Object() {f.Line_news_costTextBox, "2"}}
+        For Each b As Object() In {New Object() {f.Food_budgetTextBox, "6"}, New Object() {f.Utilities_costTextBox, "3"}, New Object() {f.Unexplained_costTextBox, "2"}}
             b(0).Focus()
             b(0).Text = b(1)
             RaiseValidated(b(0))
