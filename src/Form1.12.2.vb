@@ -56,4 +56,14 @@ Partial Public Class Form1
     End Sub
 #End Region
 
+#Region "家族プロファイル入力時のセルの編集終了（保存）"
+    '入力した家族を保存し、読み直して年齢と家族の欄を映す
+    Private Sub profile_family_datalist_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles profile_family_datalist.CellEndEdit
+        Me.FamstrutblBindingSource.EndEdit()
+        Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
+        Me.Fam_stru_tblTableAdapter.Fill(Me.MoneyDataSet.fam_stru_tbl, CInt(plan_sel_family_no.Text), CInt(sel_fami_pat_no.Text))
+        family_status_list()
+    End Sub
+#End Region
+
 End Class

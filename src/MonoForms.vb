@@ -1,12 +1,13 @@
 ﻿''' <summary>
 ''' Mono の Windows フォームで、.NET と振る舞いが違う所を合わせる。各フォームの Load から Adjust を呼ぶ。
 ''' ・DataGridView は、一覧が空の時に行が入ると、最初の行の代わりに追加用の行を選んで新しい行を作り、読み込んだ
-'''   行を表示しない。空になった一覧に最初の行が入るまでは追加用の行を隠す。
+'''   行を表示しない。空になった一覧に最初の行が入るまでは追加用の行を隠す（行が入らずに読込が終わったら戻す）。
 ''' ・DataGridView の追加用の行に入っても DefaultValuesNeeded が起きず、行を二つ足して先の空の行を確定してしまう。また
 '''   CellEndEdit の後も編集を終える処理が続くので、CellEndEdit で一覧を読み直すと落ちる。新しい行を確定するともう一度
 '''   行を足して空の行を残し、読み直した一覧の最後の行を表示しない。新しい行を Esc で取り消しても、何も入れずに離れても
 '''   残り、その後追加用の行を離れると別の行を取り消して落ちる。
 '''   追加用の行へ移ると編集を終えた行の変更を取り消し、フォームの CellEndEdit より先に新しい行を作る。
+'''   値を入れた新しい行から追加用の行に入っても行を確定せず、追加用の行を離れる所でその行を取り消して落ちる。
 ''' ・ContainerControl.Validate は何もしないので、.NET と同じく、フォーカスを離れる入力欄の値をデータに書き込む
 '''   Validate を用意する（フォームの Validate から呼ぶ）。
 ''' ・ShowDialog で開いた画面を Visible = False で隠しても ShowDialog が終わらず、呼び出し元が使えないままになる。
@@ -64,10 +65,15 @@ Module MonoForms
                             grid.AllowUserToAddRows = True
                             Dim first As DataGridViewColumn = grid.Columns.GetFirstColumn(DataGridViewElementStates.Visible)
                             If first IsNot Nothing Then grid.CurrentCell = grid.Rows(0).Cells(first.Index)
+                        ElseIf hidden AndAlso e.ListChangedType = System.ComponentModel.ListChangedType.Reset Then
+                            '行が入らずに読込が終わったら（空のまま読み直したら）すぐ追加用の行を戻す。.NET と同じく、空の一覧は
+                            '追加用の行一つを表示する（RowCount = 1）
+                            hidden = False
+                            grid.AllowUserToAddRows = True
                         ElseIf e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso grid.Rows.Count - If(grid.NewRowIndex >= 0, 1, 0) > bs.Count Then
                             '新しい行を確定すると Mono はもう一度行を足し、空の行が残る。新しい行の編集も終わらないので、一覧を
                             '読み直すと最後の行を追加用の行と見て表示しない。足した行を外し、新しい行の編集を終える
-                            removeRowAt.Invoke(grid.Rows, New Object() {grid.Rows.Count - 1})
+                            removeRowAt.Invoke(grid.Rows, New Object() {grid.Rows.Count - 1 - If(grid.NewRowIndex >= 0, 1, 0)})
                             newRowEditing.SetValue(grid, False)
                         End If
                     End Sub
@@ -91,6 +97,14 @@ Module MonoForms
                 AddHandler grid.CellValueChanged,
                     Sub(sender As Object, e As DataGridViewCellEventArgs)
                         If e.RowIndex >= 0 AndAlso grid.Rows(e.RowIndex).DataBoundItem Is added AndAlso Convert.ToString(grid(e.ColumnIndex, e.RowIndex).Value) <> "" Then added = Nothing
+                    End Sub
+                '値を入れた新しい行から追加用の行に入っても、Mono は新しい行を確定せず次の行も作らない。その後追加用の行を離れると
+                '確定していない行を取り消すので、選んだ行が消えて落ちる。.NET と同じく確定し、追加用の行で次の新しい行を作らせる
+                AddHandler grid.CellEnter,
+                    Sub(sender As Object, e As DataGridViewCellEventArgs)
+                        If e.RowIndex < 0 OrElse e.RowIndex <> grid.NewRowIndex OrElse grid.Rows(e.RowIndex).DataBoundItem IsNot Nothing OrElse Not CBool(newRowEditing.GetValue(grid)) Then Exit Sub
+                        newRowEditing.SetValue(grid, False)
+                        bs.EndEdit()
                     End Sub
                 AddHandler grid.CellEnter, Sub(sender As Object, e As DataGridViewCellEventArgs) If newRowColumn < 0 AndAlso e.RowIndex = grid.NewRowIndex Then newRowColumn = e.ColumnIndex
                 AddHandler grid.CellEnter,
@@ -142,7 +156,12 @@ Module MonoForms
                                         newRowEditing?.SetValue(grid, False)
                                         grid.AllowUserToAddRows = add
                                     End Try
-                                    If x >= 0 AndAlso y >= 0 AndAlso y < grid.RowCount AndAlso y <> grid.NewRowIndex Then grid.CurrentCell = grid(x, y)
+                                    If x >= 0 AndAlso y >= 0 AndAlso y < grid.RowCount AndAlso y <> grid.NewRowIndex Then
+                                        grid.CurrentCell = grid(x, y)
+                                    ElseIf x >= 0 AndAlso grid.NewRowIndex >= 0 Then
+                                        '追加用の行にいた時（そこで作った新しい行を取り消した時も）は、.NET と同じく追加用の行に戻す
+                                        grid.CurrentCell = grid(x, grid.NewRowIndex)
+                                    End If
                                 End Sub
                             If form.IsHandleCreated Then form.BeginInvoke(afterEdit) Else afterEdit()
                         End Sub

@@ -118,32 +118,31 @@ Public Class Form1JobsATests
     End Sub
 
     <Fact>
-    Public Sub J12_family_member_added_in_the_grid_stays_listed_after_another_tab()
+    Public Sub J12_two_family_members_entered_one_after_another_are_saved()
         Dim f = OpenForm1()
         Dim g = f.profile_family_datalist
-        '追加用の行に家族を入れて行を離れると、空の行は残らない
-        Assert.True(TypeCell(g, 0, g.NewRowIndex, "山田 花子"))
-        Assert.True(TypeCell(g, 1, 1, "配偶者"))
-        Assert.True(TypeCell(g, 2, 1, "1982/04/02"))
-        Assert.True(TypeCell(g, 5, 1, "女"))
-        g.CurrentCell = g(0, 0)
-        Application.DoEvents()
-        Assert.Equal(3, g.RowCount)
-        Assert.Equal(2, g.NewRowIndex)
-
-        '支出のタブで食費を入れて（家族も保存される）プロフィールに戻っても、二人と追加用の行が並ぶ
+        g.Focus()
+        'マウスで追加用の行の名前を押して打ち、そのまま次の追加用の行の名前を押して打ち、その生年月日を押して打つ
+        ClickCell(g, 0, g.NewRowIndex)
+        g.BeginEdit(True)
+        g.EditingControl.Text = "山田 花子"
+        ClickCell(g, 0, g.NewRowIndex)
+        g.BeginEdit(True)
+        g.EditingControl.Text = "山田 一郎"
+        ClickCell(g, 2, 2)
+        g.BeginEdit(True)
+        g.EditingControl.Text = "2015/06/10"
+        ClickCell(g, 4, 2)
+        Assert.True(TypeCell(g, 1, 2, "子供１"))
+        Assert.True(TypeCell(g, 5, 2, "男"))
+        '二人とも一覧で一人ずつ保存され（本人はそのまま）、年齢は基準日 2024/04/01 の満年齢になって一覧と家族の欄に出る
+        Assert.Equal("山田 太郎,山田 花子,山田 一郎", Scalar("SELECT group_concat(fam_name) FROM (SELECT fam_name FROM fam_stru_tbl WHERE family_no = 1 AND fami_pat_no = 1 ORDER BY id)"))
+        Assert.Equal(8, CInt(g(3, 2).Value))
+        Assert.Equal("山田 一郎様(8)", f.name_fam3.Text)
+        '別のタブから戻っても、三人と追加用の行が並ぶ
         SelectTab(f, f.pay_tab)
-        f.Food_budgetTextBox.Focus()
-        f.Food_budgetTextBox.Text = "6"
-        RaiseValidated(f.Food_budgetTextBox)
         SelectTab(f, f.profile_tab)
-        Assert.Equal(1L, Scalar("SELECT count(*) FROM fam_stru_tbl WHERE family_no = 1 AND fami_pat_no = 1 AND fam_name = '山田 花子'"))
-        Assert.Equal(3, g.RowCount)
-        Assert.Equal("山田 花子", g(0, 1).Value)
-        '年齢は入れず、基準日 2024/04/01 の満年齢になり、家族の欄に出る
-        Assert.Equal(41L, Scalar("SELECT age FROM fam_stru_tbl WHERE fam_name = '山田 花子'"))
-        f.family_status_list()
-        Assert.Equal("山田 花子様(41)", f.name_fam2.Text)
+        Assert.Equal(4, g.RowCount)
     End Sub
 
     <Fact>
@@ -272,6 +271,18 @@ Public Class Form1JobsATests
         Assert.Equal("1000000", f.lifeplan_income_text.Text)
         Assert.Equal("250000", f.lifeplan_pay_text.Text)
         Assert.Equal(250000L, Scalar("SELECT all_pay FROM fam_pat_tbl WHERE family_no = 1 AND fami_pat_no = 1"))
+
+        '今後の収入に、マウスで追加用の行を押して項目を打ち、そのまま次の追加用の行を押して打っても、落ちずに二つ並ぶ
+        Dim g = f.future_income_datalist
+        Dim n As Integer = g.NewRowIndex
+        ClickCell(g, 0, n)
+        g.BeginEdit(True)
+        g.EditingControl.Text = "退職金"
+        ClickCell(g, 0, g.NewRowIndex)
+        g.BeginEdit(True)
+        g.EditingControl.Text = "年金"
+        ClickCell(g, 1, n + 1)
+        Assert.Equal({"退職金", "年金"}, {g(0, n).Value, g(0, n + 1).Value})
     End Sub
 
     <Fact>

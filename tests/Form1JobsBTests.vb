@@ -58,13 +58,6 @@ Public Class Form1JobsBTests
         Exec("INSERT INTO fam_stru_tbl (family_no, fami_pat_no, fam_stru_no, fam_name, relation_mno, fam_birthday, sex_mno, age) VALUES (1, 1, " & no & ", '" & name & "', '" & relation & "', '" & birthday & "', '男', " & age & ")")
     End Sub
 
-    '一覧のセルをマウスで押す（利用者と同じく、押した所のセルに入る）
-    Private Shared Sub ClickCell(ByVal g As DataGridView, ByVal col As Integer, ByVal row As Integer)
-        Dim r = g.GetCellDisplayRectangle(col, row, False)
-        GetType(DataGridView).GetMethod("OnMouseDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(g, New Object() {New MouseEventArgs(MouseButtons.Left, 1, r.X + 5, r.Y + r.Height \ 2, 0)})
-        Application.DoEvents()
-    End Sub
-
     '入力欄に入れて、次の入力欄へ移る
     Private Shared Sub Type(ByVal box As Control, ByVal text As String, ByVal [next] As Control)
         box.Focus()

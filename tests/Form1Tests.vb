@@ -27,6 +27,27 @@ Public Class Form1Tests
         End Try
     End Sub
 
+    ''' <summary>家族のいないパターン（money.sql のパターン2）は、入力のタブを外し、反映と出力のボタンを使えなくする。</summary>
+    <Fact>
+    Public Sub Load_of_a_pattern_without_family_hides_the_input_tabs()
+        FreshDb()
+        AutoCloseMessages()
+        Dim f As New Form1()
+        Try
+            f.plan_sel_family_no.Text = "1"
+            f.sel_fami_pat_no.Text = "2"
+            f.Show()
+            Application.DoEvents()
+
+            Assert.Equal(1, f.profile_family_datalist.RowCount)
+            Assert.DoesNotContain(f.financial_assets_tab, f.main_program_tabcontrol.TabPages.Cast(Of TabPage))
+            Assert.False(f.reflect_btn.Enabled)
+            Assert.False(f.cash_flow_btn.Enabled)
+        Finally
+            f.Dispose()
+        End Try
+    End Sub
+
     ''' <summary>Load も、もしもの時のコンボのマスタ（DataSet1）と emergency_pat_tbl を読み込む。</summary>
     <Fact>
     Public Sub Load_fills_the_scenario_masters_and_totals()

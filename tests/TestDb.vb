@@ -67,4 +67,11 @@ Module TestDb
         Application.DoEvents()
     End Sub
 
+    '一覧のセルをマウスで押す（利用者と同じく、押した所のセルに入る）
+    Public Sub ClickCell(ByVal g As DataGridView, ByVal col As Integer, ByVal row As Integer)
+        Dim r = g.GetCellDisplayRectangle(col, row, False)
+        GetType(DataGridView).GetMethod("OnMouseDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(g, New Object() {New MouseEventArgs(MouseButtons.Left, 1, r.X + 5, r.Y + r.Height \ 2, 0)})
+        Application.DoEvents()
+    End Sub
+
 End Module
