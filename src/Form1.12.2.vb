@@ -10,6 +10,8 @@ Partial Public Class Form1
         ' already started.
         e.Row.Cells("profile_family_no_colum3").Value = plan_sel_family_no.Text
         e.Row.Cells("profile_fami_pat_no_colum3").Value = sel_fami_pat_no.Text
+        ' 1行目の続柄は変えられない（CellBeginEdit）ので、本人にしておく
+        If e.Row.Index = 0 Then e.Row.Cells("profile_relation_colum").Value = "本人"
 
     End Sub
 #End Region

@@ -43,6 +43,9 @@ Public Class Form1Tests
             Assert.DoesNotContain(f.financial_assets_tab, f.main_program_tabcontrol.TabPages.Cast(Of TabPage))
             Assert.False(f.reflect_btn.Enabled)
             Assert.False(f.cash_flow_btn.Enabled)
+            '最初に入れる人は本人（1行目の続柄は変えられない）
+            TypeCell(f.profile_family_datalist, "fam_name", 0, "山田 次郎")
+            Assert.Equal("本人", f.MoneyDataSet.fam_stru_tbl(0).relation_mno)  '保存して読み直した行
         Finally
             f.Dispose()
         End Try
