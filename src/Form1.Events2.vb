@@ -321,6 +321,11 @@ Partial Public Class Form1
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
         Me.Life_ins_tblTableAdapter.Fill(Me.MoneyDataSet.life_ins_tbl, CInt(plan_sel_family_no.Text), CInt(sel_fami_pat_no.Text))
         Dim dgv As DataGridView = DirectCast(sender, DataGridView)
+        '契約年齢は被保険者の契約年の年齢
+        If (dgv.Columns(e.ColumnIndex).Name = "life_ins_cont_year_colum" Or dgv.Columns(e.ColumnIndex).Name = "life_ins_insure_colum") AndAlso Not dgv.Rows(e.RowIndex).IsNewRow AndAlso Not IsDBNull(dgv.Item(3, e.RowIndex).Value) And Not IsDBNull(dgv.Item(6, e.RowIndex).Value) Then
+            Me.MoneyDataSet.life_ins_tbl(e.RowIndex).cont_age = family_year_status(dgv.Item(3, e.RowIndex).Value, 0, dgv.Item(6, e.RowIndex).Value)
+            Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
+        End If
         Dim year As Double   '基準年からの納付額
         Dim all_pat_m As Double '基準年の納付額
         If dgv.Columns(e.ColumnIndex).Name = "life_ins_annual_premium_colum" Or dgv.Columns(e.ColumnIndex).Name = "life_ins_pay_period_colum" Or dgv.Columns(e.ColumnIndex).Name = "life_ins_cont_year_colum" Then
@@ -434,6 +439,11 @@ Partial Public Class Form1
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
         Me.Damage_ins_tblTableAdapter.Fill(Me.MoneyDataSet.damage_ins_tbl, CInt(plan_sel_family_no.Text), CInt(sel_fami_pat_no.Text))
         Dim dgv As DataGridView = DirectCast(sender, DataGridView)
+        '契約年齢は被保険者の契約年の年齢
+        If (dgv.Columns(e.ColumnIndex).Name = "damage_ins_cont_year_colum" Or dgv.Columns(e.ColumnIndex).Name = "damage_ins_insure_colum") AndAlso Not dgv.Rows(e.RowIndex).IsNewRow AndAlso Not IsDBNull(dgv.Item(3, e.RowIndex).Value) And Not IsDBNull(dgv.Item(5, e.RowIndex).Value) Then
+            Me.MoneyDataSet.damage_ins_tbl(e.RowIndex).cont_age = family_year_status(dgv.Item(3, e.RowIndex).Value, 0, dgv.Item(5, e.RowIndex).Value)
+            Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
+        End If
         Dim year As Double   '基準年からの納付額
         Dim all_pat_m As Double '基準年の納付額
         If dgv.Columns(e.ColumnIndex).Name = "damage_ins_annual_premium_colum" Or dgv.Columns(e.ColumnIndex).Name = "damage_ins_pay_period_colum" Or dgv.Columns(e.ColumnIndex).Name = "damage_ins_cont_year_colum" Then
@@ -989,6 +999,13 @@ Partial Public Class Form1
         Me.HousetblBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
         Me.House_tblTableAdapter.Fill(Me.MoneyDataSet.house_tbl, CInt(plan_sel_family_no.Text), CInt(sel_fami_pat_no.Text))
+        '総額は固定資産税・駐車場代・管理費・保険料の合計
+        Dim col As String = house_datalist.Columns(e.ColumnIndex).Name
+        If (col = "house_propertytax_colum" Or col = "house_parkingfees_colum" Or col = "house_commonexpenses_colum" Or col = "house_insurance_colum") AndAlso Not house_datalist.Rows(e.RowIndex).IsNewRow Then
+            Dim r As DataRow = Me.MoneyDataSet.house_tbl(e.RowIndex)
+            r("all_expenses") = cf_val(r, "property_tax") + cf_val(r, "parking_fees") + cf_val(r, "common_expenses") + cf_val(r, "insurance")
+            Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
+        End If
         cf_total(Sub() cf_house(0), "house_all", house_all)
     End Sub
 
@@ -1060,6 +1077,7 @@ Partial Public Class Form1
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
         Me.Durable_goods_tblTableAdapter.Fill(Me.MoneyDataSet.durable_goods_tbl, CInt(plan_sel_family_no.Text), CInt(sel_fami_pat_no.Text))
         cf_total(Sub() cf_durable(0), "values", durable_goods_all)
+        buy_val_sum(Me.MoneyDataSet.durable_goods_tbl)
     End Sub
 
 #End Region
@@ -1130,9 +1148,20 @@ Partial Public Class Form1
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
         Me.Leisure_tblTableAdapter.Fill(Me.MoneyDataSet.leisure_tbl, CInt(plan_sel_family_no.Text), CInt(sel_fami_pat_no.Text))
         cf_total(Sub() cf_leisure(0), "values", leisure_all)
+        buy_val_sum(Me.MoneyDataSet.leisure_tbl)
     End Sub
 
 #End Region
+
+    '耐久消費財・レジャー資金の一覧の行ごとの購入予算計：反映と同じ購入の回数だけ予算額を足す（上昇率はかけない）
+    Private Sub buy_val_sum(ByVal dt As DataTable)
+        For Each r As DataRow In dt.Rows
+            If Not IsDBNull(r("buy_sche_time")) And Not IsDBNull(r("buy_budget")) Then
+                r("buy_val") = cf_buy(r, 0).Count * r("buy_budget")
+            End If
+        Next
+        Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
+    End Sub
 
 #Region "second_life_datalist"
     Private Sub second_life_datalist_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles second_life_datalist.CellEnter
@@ -1223,6 +1252,13 @@ Partial Public Class Form1
         Me.ChildmartblBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
         Me.Child_mar_tblTableAdapter.Fill(Me.MoneyDataSet.child_mar_tbl, CInt(plan_sel_family_no.Text), CInt(sel_fami_pat_no.Text))
+        '援助年はお子様が援助年齢になる年
+        Dim col As String = child_mar_datalist.Columns(e.ColumnIndex).Name
+        If (col = "childmar_fsno_colum" Or col = "childmar_hopeaidage_colum") AndAlso Not child_mar_datalist.Rows(e.RowIndex).IsNewRow AndAlso Not IsDBNull(child_mar_datalist.Item(0, e.RowIndex).Value) And Not IsDBNull(child_mar_datalist.Item(1, e.RowIndex).Value) Then
+            Me.MoneyDataSet.child_mar_tbl(e.RowIndex).hope_aid_year = family_age_status(child_mar_datalist.Item(0, e.RowIndex).Value, 0, child_mar_datalist.Item(1, e.RowIndex).Value)
+            Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
+        End If
+        cf_total(Sub() cf_child_mar(0), "values", child_mar_all)
     End Sub
 
 #End Region

@@ -220,4 +220,38 @@ Public Class Form1TotalsTests
         Assert.Empty(Messages)
     End Sub
 
+    <Fact>
+    Public Sub J17_J14_living_plan_rows_get_their_computed_columns()
+        Exec("INSERT INTO fam_stru_tbl (family_no, fami_pat_no, fam_stru_no, fam_name, relation_mno, fam_birthday, sex_mno, age) VALUES (1, 1, 2, '山田 一郎', '子供１', '2015/06/10', '男', 8)")
+        Exec("UPDATE increase_budget_pay_tbl SET durable_goods_ip_per = 2 WHERE family_no = 1 AND fami_pat_no = 1")
+        Dim f = OpenForm1()
+        f.main_program_tabcontrol.SelectedTab = f.future_lifeeve_tab
+        Application.DoEvents()
+        Dim g As DataGridView = f.durable_goods_datalist
+        TypeCell(g, "buy_budget", g.NewRowIndex, "20")
+        TypeCell(g, "cons_timing", 0, "5")
+        TypeCell(g, "cons_endage", 0, "60")
+        TypeCell(g, "buy_sche_time", 0, "1")
+        TypeCell(f.house_datalist, "property_tax", f.house_datalist.NewRowIndex, "10")
+        TypeCell(f.house_datalist, "insurance", 0, "3")
+        f.main_program_tabcontrol.SelectedTab = f.child_lifeeve_tab
+        Application.DoEvents()
+        TypeCell(f.child_mar_datalist, "child_mar_fs_no", f.child_mar_datalist.NewRowIndex, "山田 一郎")
+        TypeCell(f.child_mar_datalist, "hope_aid_age", 0, "20")
+        TypeCell(f.child_mar_datalist, "hope_aid_val", 0, "100")
+        f.main_program_tabcontrol.SelectedTab = f.financial_assets_tab
+        Application.DoEvents()
+        TypeCell(f.life_ins_datalist, "insure_fs_no", f.life_ins_datalist.NewRowIndex, "山田 太郎")
+        TypeCell(f.life_ins_datalist, "cont_year", 0, "2020")
+        '耐久消費財は2025年から5年ごとに本人60歳の2041年まで4回：購入予算計は 20×4 = 80（上昇率 2％はかけない）
+        Assert.Equal(80, CInt(Scalar("SELECT buy_val FROM durable_goods_tbl")))
+        Assert.Equal(80, CInt(g.Rows(0).Cells("durablegoods_allvalue_colum").Value))
+        '総額は固定資産税 10＋保険料 3、援助年は基準年2024年に8歳の子が20歳になる2036年（援助合計 100）、契約年齢は1980年生まれが2020年に40歳
+        Assert.Equal(13, CInt(Scalar("SELECT all_expenses FROM house_tbl")))
+        Assert.Equal(2036, CInt(Scalar("SELECT hope_aid_year FROM child_mar_tbl")))
+        Assert.Equal(100, CInt(Pattern("help_all")))
+        Assert.Equal(40, CInt(Scalar("SELECT cont_age FROM life_ins_tbl")))
+        Assert.Empty(Messages)
+    End Sub
+
 End Class
