@@ -195,6 +195,16 @@ Public Class Form2Tests
         Type(f, f.closing_month, "x", f.pat_sel_pat_name_text1)
         Assert.Equal(6L, Scalar("SELECT closing_month FROM family_tbl WHERE family_no = 1"))
         Assert.Equal({"決算月は数字で入れてください"}, Messages)
+
+        '編集で開く Form1 の見出しの決算月も家族の決算月
+        Dim shown As String = Nothing
+        WhenShown(Function(x) TypeOf x Is Form1,
+                  Sub(x)
+                      shown = DirectCast(x, Form1).closing_month.Text
+                      DirectCast(x, Form1).back_menu_btn.PerformClick()
+                  End Sub)
+        f.up_btn1.PerformClick()
+        Assert.Equal("6", shown)
     End Sub
 
     <Fact>

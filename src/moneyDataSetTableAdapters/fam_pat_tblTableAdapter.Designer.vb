@@ -2694,7 +2694,7 @@ Namespace moneyDataSetTableAdapters
             Me._commandCollection = New Global.System.Data.SqlServerCe.SqlCeCommand(12) {}
             Me._commandCollection(0) = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._commandCollection(0).Connection = Me.Connection
-            Me._commandCollection(0).CommandText = "SELECT id, family_no, fami_pat_no, pat_name, pat_detail, base_date, update_date, closing_month, all_"& _ 
+            Me._commandCollection(0).CommandText = "SELECT id, family_no, fami_pat_no, pat_name, pat_detail, base_date, update_date, (SELECT closing_month FROM family_tbl WHERE family_tbl.family_no = fam_pat_tbl.family_no) AS closing_month, all_"& _ 
                 "income, all_pay, insert_date, fin_all, real_state_all, loan_all, li_ins_all, da_ins_all, ins_all, al"& _ 
                 "l_inc_all, oth_inc_all, disp_inc_all, re_int_all, tmp_inc_all, ano_inc_all, soc_ins_all, tax_all, pa"& _ 
                 "yment_all, housing_all, education_all, help_all, durable_goods_all, lesure_all, second_life_all, li_"& _ 
