@@ -15,6 +15,7 @@
 ''' ・入力欄の値をデータに書いても、同じ列に結び付いたほかの入力欄は古い値のままなので、.NET と同じく書いた値を映す。
 ''' ・ShowDialog が使えなくしたほかのフォームは FormClosed でしか戻らないので、.NET と同じく Dispose で閉じた時も戻す。
 ''' ・結び付いた一覧が空になっても、入力欄は前の行の値を表示したままになる。
+''' ・BindingSource.EndEdit が、コードが入力欄に入れた値を行に書き込まない（.NET は書き込む）。
 ''' </summary>
 Module MonoForms
 
@@ -183,6 +184,24 @@ Module MonoForms
                     Dim src As BindingSource = TryCast(b.DataSource, BindingSource)
                     If src IsNot Nothing AndAlso b.PropertyName = "Text" Then
                         AddHandler src.ListChanged, Sub(sender As Object, e As System.ComponentModel.ListChangedEventArgs) If src.Count = 0 Then input.Text = ""
+                    End If
+                    '.NET の EndEdit は、コードが値を入れた入力欄の値も行に書き込む（Mono は書き込まないので、後で別の入力欄の保存が
+                    '行の古い値を保存し、合計などが戻る）。利用者が打っていない入力欄が行の値と違う値になったら、その時に行に書く
+                    '（書けない値は、.NET と同じく書かない）。MaskedTextBox はマスクを付けて表示するので、行の値とは比べない
+                    If b.PropertyName = "Text" AndAlso b.DataSourceUpdateMode = DataSourceUpdateMode.OnValidation AndAlso (TypeOf c Is TextBox OrElse TypeOf c Is Label) Then
+                        Dim bound As Binding = b
+                        AddHandler c.TextChanged,
+                            Sub(sender As Object, e As EventArgs)
+                                Dim m As BindingManagerBase = bound.BindingManagerBase
+                                If input.Focused OrElse m Is Nothing OrElse m.Position < 0 Then Exit Sub
+                                If Convert.ToString(m.GetItemProperties().Find(bound.BindingMemberInfo.BindingField, True)?.GetValue(m.Current)) = input.Text Then Exit Sub
+                                Try
+                                    bound.WriteValue()
+                                Catch ex As Exception
+                                    Exit Sub
+                                End Try
+                                ShowWritten(input)
+                            End Sub
                     End If
                 Next
             End If

@@ -271,6 +271,21 @@ Public Class Form1JobsBTests
     End Sub
 
     <Fact>
+    Public Sub J24_scenario_leisure_total_survives_a_change_entry()
+        Dim f = OpenForm1()
+        SelectTab(f, f.maineme_future_lifeeve_tab)
+        Dim g As DataGridView = f.maineme_leisure_datalist
+        TypeCell(g, "buy_budget", g.NewRowIndex, "100000")
+        TypeCell(g, "buy_sche_time", 0, "0")
+        Type(f.maineme_leisure_chg, "50000", f.maineme_second_life_chg)
+
+        'レジャーの合計は、変更の保存で前の値に戻らない
+        Dim where As String = " FROM emergency_pat_tbl WHERE family_no = 1 AND fami_pat_no = 1 AND emergency_pat_no = 1"
+        Assert.Equal(100000, CInt(Scalar("SELECT leisure_all" & where)))
+        Assert.Equal(50000, CInt(Scalar("SELECT leisure_val" & where)))
+    End Sub
+
+    <Fact>
     Public Sub J25_scenario_child_support_and_death_and_care_funds_are_stored()
         AddChild(2, "山田 一郎", "子供１", "2015/06/10", 8)
         Dim f = OpenForm1()
