@@ -2,6 +2,12 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
 #Region "企業手当て"
+    Private Sub Bus_bene_fs_noTextBox1_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Bus_bene_fs_noTextBox1.Validated
+        Me.Validate()
+        Me.BusbenetblBindingSource.EndEdit()
+        Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
+    End Sub
+
     Private Sub Death_retire_20TextBox1_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Death_retire_20TextBox1.Validating
         obj.NumCkTxn(sender, e)
     End Sub
@@ -59,6 +65,12 @@ Partial Public Class Form1
     Private Sub Bedrid_bene_yearTextBox1_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Bedrid_bene_yearTextBox1.Validated
         Me.Validate()
         Me.BusbenetblBindingSource.EndEdit()
+        Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
+    End Sub
+
+    Private Sub Bus_bene_fs_noTextBox2_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Bus_bene_fs_noTextBox2.Validated
+        Me.Validate()
+        Me.Busbenetbl1BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
     End Sub
 

@@ -1795,6 +1795,27 @@ Partial Public Class Form1
         End Select
     End Sub
 
+    Private Sub future_income_datalist_DefaultValuesNeeded(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles future_income_datalist.DefaultValuesNeeded
+        e.Row.Cells("FamilynoDataGridViewTextBoxColumn1").Value = plan_sel_family_no.Text
+        e.Row.Cells("FamipatnoDataGridViewTextBoxColumn1").Value = sel_fami_pat_no.Text
+        e.Row.Cells("Column72").Value = 0
+        '項目番号は、このパターンでまだ使われていない一番小さい番号
+        Dim no As Integer = 1
+        Do While Me.MoneyDataSet.future_inc_tbl.Select("future_inc_no = " & no).Length > 0
+            no = no + 1
+        Loop
+        e.Row.Cells("FutureincnoDataGridViewTextBoxColumn").Value = no
+    End Sub
+
+    Private Sub future_income_datalist_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles future_income_datalist.CellEndEdit
+        Me.FutureinctblBindingSource.EndEdit()
+        Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
+        Me.Future_inc_tblTableAdapter.Fill(Me.MoneyDataSet.future_inc_tbl, CInt(plan_sel_family_no.Text), CInt(sel_fami_pat_no.Text))
+        cals.plan_sel_family_no = plan_sel_family_no
+        cals.sel_fami_pat_no = sel_fami_pat_no
+        cals.all_inc_cals(Me)
+    End Sub
+
 #End Region
 
 #Region "future_payment_datalist"
@@ -1807,6 +1828,27 @@ Partial Public Class Form1
             Case 1  '金額
                 future_payment_datalist.ImeMode = ImeMode.Disable
         End Select
+    End Sub
+
+    Private Sub future_payment_datalist_DefaultValuesNeeded(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles future_payment_datalist.DefaultValuesNeeded
+        e.Row.Cells("FamilynoDataGridViewTextBoxColumn2").Value = plan_sel_family_no.Text
+        e.Row.Cells("FamipatnoDataGridViewTextBoxColumn2").Value = sel_fami_pat_no.Text
+        e.Row.Cells("Column74").Value = 0
+        '項目番号は、このパターンでまだ使われていない一番小さい番号
+        Dim no As Integer = 1
+        Do While Me.MoneyDataSet.future_pay_tbl.Select("future_pay_no = " & no).Length > 0
+            no = no + 1
+        Loop
+        e.Row.Cells("FuturepaynoDataGridViewTextBoxColumn").Value = no
+    End Sub
+
+    Private Sub future_payment_datalist_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles future_payment_datalist.CellEndEdit
+        Me.FuturepaytblBindingSource.EndEdit()
+        Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
+        Me.Future_pay_tblTableAdapter.Fill(Me.MoneyDataSet.future_pay_tbl, CInt(plan_sel_family_no.Text), CInt(sel_fami_pat_no.Text))
+        cals.plan_sel_family_no = plan_sel_family_no
+        cals.sel_fami_pat_no = sel_fami_pat_no
+        cals.all_pay_cals(Me)
     End Sub
 
 #End Region

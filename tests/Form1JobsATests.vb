@@ -278,6 +278,10 @@ Public Class Form1JobsATests
         g.EditingControl.Text = "年金"
         ClickCell(g, 1, n + 1)
         Assert.Equal({"退職金", "年金"}, {g(0, n).Value, g(0, n + 1).Value})
+        '打った項目は表の保存で money.sdf に入り、今後の収入の合計も続く
+        TypeCell(g, "future_inc_val", n, "500000")
+        Assert.Equal(2L, Scalar("SELECT COUNT(*) FROM future_inc_tbl WHERE family_no = 1 AND fami_pat_no = 1 AND future_inc_name IN ('退職金', '年金')"))
+        Assert.Equal("1500000", f.future_income_all.Text)
     End Sub
 
     <Fact>

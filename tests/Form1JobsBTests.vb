@@ -151,9 +151,9 @@ Public Class Form1JobsBTests
         Assert.Equal(1, f.surpen_fai_datalist1.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
 
         '企業手当て：本人と配偶者
-        Type(f.Death_retire_20TextBox1, "1000000", f.Death_retire_30TextBox1)
+        Type(f.Bus_bene_fs_noTextBox1, "山田 太郎", f.Death_retire_20TextBox1)
         Type(f.Bedrid_yea_valTextBox2, "2000000", f.Death_retire_20TextBox2)
-        Assert.Equal(1000000, CInt(Scalar("SELECT death_retire_20 FROM bus_bene_tbl WHERE family_no = 1 AND fami_pat_no = 1 AND bus_bene_no = 1")))
+        Assert.Equal("山田 太郎", Scalar("SELECT bus_bene_fs_no FROM bus_bene_tbl WHERE family_no = 1 AND fami_pat_no = 1 AND bus_bene_no = 1"))
         Assert.Equal(2000000, CInt(Scalar("SELECT bedrid_yea_val FROM bus_bene_tbl WHERE family_no = 1 AND fami_pat_no = 1 AND bus_bene_no = 2")))
     End Sub
 
