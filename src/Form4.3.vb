@@ -10,7 +10,7 @@ Partial Public Class Form4
         Me.Pension_cal_tblTableAdapter.Fill(Me.MoneyDataSet.pension_cal_tbl, CInt(family_no_text.Text), CInt(fami_pat_no_text.Text), fs_type_text.Text)
     End Sub
 
-    Private Sub premium_mon_text_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles all_premium_mon_text.Validated, zero_premium_mon_text.Validated, qua_premium_mon_text.Validated, half_premium_mon_text.Validated, thqua_premium_mon_text.Validated
+    Private Sub premium_mon_text_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles all_premium_mon_text.Validated, zero_premium_mon_text.Validated, qua_premium_mon_text.Validated, half_premium_mon_text.Validated, thqua_premium_mon_text.Validated, pre_mon_base_text.Validated, join_able_year_text.Validated
 
         Call calcRetirememtBasicPension1()
 
@@ -20,7 +20,7 @@ Partial Public Class Form4
 
     End Sub
 
-    Private Sub premium_mon2_text_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles all_premium_mon2_text.Validated, half_premium_mon2_text.Validated, zero_premium_mon2_text.Validated
+    Private Sub premium_mon2_text_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles all_premium_mon2_text.Validated, half_premium_mon2_text.Validated, zero_premium_mon2_text.Validated, pre_mon_base2_text.Validated, join_able_year2_text.Validated
 
         Call calcRetirememtBasicPension2()
 

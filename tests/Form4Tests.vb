@@ -30,14 +30,19 @@ Public Class Form4Tests
             Assert.Equal("683288", f4.base_pension_text.Text)
             '同じ列の下の式（老齢基礎年金の2つ目）も、入れた月数を映す
             Assert.Equal("360", f4.all_premium_mon2_text.Text)
+            '加入可能年数を 30 年に直しても計算し直して書く：780900 × 420 / (30 × 12) = 911050
+            f4.join_able_year_text.Text = "30"
+            RaiseValidated(f4.join_able_year_text)
+            Assert.Equal("911050", f4.base_pension_text.Text)
             Using conn As New SqlCeConnection(App.MySettings.Default.moneyConnectionString)
                 conn.Open()
-                Using cmd As New SqlCeCommand("SELECT all_premium_mon, zero_premium_mon, base_pension FROM pension_cal_tbl WHERE family_no = 1 AND fami_pat_no = 1 AND fs_type_no = '1'", conn)
+                Using cmd As New SqlCeCommand("SELECT all_premium_mon, zero_premium_mon, base_pension, join_able_year FROM pension_cal_tbl WHERE family_no = 1 AND fami_pat_no = 1 AND fs_type_no = '1'", conn)
                     Using reader As SqlCeDataReader = cmd.ExecuteReader()
                         Assert.True(reader.Read())
                         Assert.Equal(360, CInt(reader(0)))
                         Assert.Equal(120, CInt(reader(1)))
-                        Assert.Equal(683288, CInt(reader(2)))
+                        Assert.Equal(911050, CInt(reader(2)))
+                        Assert.Equal(30, CInt(reader(3)))
                     End Using
                 End Using
             End Using
