@@ -1783,6 +1783,15 @@ Partial Public Class Form1
         cals.eme_inc_cals(Me)
     End Sub
 
+    '一覧 dt の項目番号（列 col）で、このパターンでまだ使われていない一番小さい番号
+    Private Function free_no(ByVal dt As DataTable, ByVal col As String) As Integer
+        Dim no As Integer = 1
+        Do While dt.Select(col & " = " & no).Length > 0
+            no = no + 1
+        Loop
+        Return no
+    End Function
+
 #Region "future_income_datalist"
     Private Sub future_income_datalist_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles future_income_datalist.CellEnter
         Dim cols() As Integer = {1}
@@ -1799,12 +1808,7 @@ Partial Public Class Form1
         e.Row.Cells("FamilynoDataGridViewTextBoxColumn1").Value = plan_sel_family_no.Text
         e.Row.Cells("FamipatnoDataGridViewTextBoxColumn1").Value = sel_fami_pat_no.Text
         e.Row.Cells("Column72").Value = 0
-        '項目番号は、このパターンでまだ使われていない一番小さい番号
-        Dim no As Integer = 1
-        Do While Me.MoneyDataSet.future_inc_tbl.Select("future_inc_no = " & no).Length > 0
-            no = no + 1
-        Loop
-        e.Row.Cells("FutureincnoDataGridViewTextBoxColumn").Value = no
+        e.Row.Cells("FutureincnoDataGridViewTextBoxColumn").Value = free_no(Me.MoneyDataSet.future_inc_tbl, "future_inc_no")
     End Sub
 
     Private Sub future_income_datalist_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles future_income_datalist.CellEndEdit
@@ -1834,12 +1838,7 @@ Partial Public Class Form1
         e.Row.Cells("FamilynoDataGridViewTextBoxColumn2").Value = plan_sel_family_no.Text
         e.Row.Cells("FamipatnoDataGridViewTextBoxColumn2").Value = sel_fami_pat_no.Text
         e.Row.Cells("Column74").Value = 0
-        '項目番号は、このパターンでまだ使われていない一番小さい番号
-        Dim no As Integer = 1
-        Do While Me.MoneyDataSet.future_pay_tbl.Select("future_pay_no = " & no).Length > 0
-            no = no + 1
-        Loop
-        e.Row.Cells("FuturepaynoDataGridViewTextBoxColumn").Value = no
+        e.Row.Cells("FuturepaynoDataGridViewTextBoxColumn").Value = free_no(Me.MoneyDataSet.future_pay_tbl, "future_pay_no")
     End Sub
 
     Private Sub future_payment_datalist_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles future_payment_datalist.CellEndEdit
