@@ -143,6 +143,8 @@ Partial Public Class Form1
 
         Dim ele_val, ele_val_1 As Double
         Dim round_ele As Double
+        Dim ele_total As Double
+        Double.TryParse(Me.chi_edu_ele_school_val2.Text, ele_total)
         ' With no matching master row, nothing is recomputed, saved or refreshed, and the labels
         ' keep their old text.
         If edu_mst.Rows.Count > 0 Then
@@ -151,16 +153,16 @@ Partial Public Class Form1
                     ' The child is already past first grade, so the entered total is spread evenly
                     ' over the remaining years. With school_age 6 and grade 3, 1000 is spread over
                     ' 4 years and gives 250 a year. Ceiling rounds up, so the yearly sum can
-                    ' exceed the total. The text box must hold a number.
-                    ele_val = Math.Ceiling(Me.chi_edu_ele_school_val2.Text / (edu_mst(0).school_age - child_edu_tbl2(0).sch_status_grade + 1))
+                    ' exceed the total. A text box that holds no number counts as zero.
+                    ele_val = Math.Ceiling(ele_total / (edu_mst(0).school_age - child_edu_tbl2(0).sch_status_grade + 1))
                     ele_val_1 = ele_val
                 Else
                     ' The total is split in proportion to the master's first-year and later-year
                     ' costs. With first 150, next 100 and school_age 6, round_ele is 650, and an
                     ' entry of 1300 gives 300 for year one and 200 for each later year.
                     round_ele = CDbl(edu_mst(0).first_year_money + edu_mst(0).next_year_money * (edu_mst(0).school_age - 1))
-                    ele_val = Math.Ceiling(Me.chi_edu_ele_school_val2.Text * edu_mst(0).first_year_money / round_ele)
-                    ele_val_1 = Math.Ceiling(Me.chi_edu_ele_school_val2.Text * edu_mst(0).next_year_money / round_ele)
+                    ele_val = Math.Ceiling(ele_total * edu_mst(0).first_year_money / round_ele)
+                    ele_val_1 = Math.Ceiling(ele_total * edu_mst(0).next_year_money / round_ele)
                 End If
 
             ElseIf child_edu_tbl2(0).sch_status_mno = "大学" Or child_edu_tbl2(0).sch_status_mno = "高校" Or child_edu_tbl2(0).sch_status_mno = "中学校" Then
@@ -168,8 +170,8 @@ Partial Public Class Form1
                 ele_val_1 = ele_val
             Else
                 round_ele = CDbl(edu_mst(0).first_year_money + edu_mst(0).next_year_money * (edu_mst(0).school_age - 1))
-                ele_val = Math.Ceiling(Me.chi_edu_ele_school_val2.Text * edu_mst(0).first_year_money / round_ele)
-                ele_val_1 = Math.Ceiling(Me.chi_edu_ele_school_val2.Text * edu_mst(0).next_year_money / round_ele)
+                ele_val = Math.Ceiling(ele_total * edu_mst(0).first_year_money / round_ele)
+                ele_val_1 = Math.Ceiling(ele_total * edu_mst(0).next_year_money / round_ele)
             End If
 
             ' m counts years from the base year, and each grown amount is (1 + g/100)^m times the
