@@ -288,9 +288,9 @@ Partial Public Class Form1
 
             End If
 
-            ' An empty status means the child is not yet enrolled. All six years are rewritten
+            ' An empty or pre-elementary status means the child has not yet entered elementary school. All six years are rewritten
             ' here, starting at the entry offset, and this overrides any grade block above.
-            If tbl409(0).sch_status_mno = "" Then
+            If tbl409(0).sch_status_mno <> "小学校" And tbl409(0).sch_status_mno <> "大学" And tbl409(0).sch_status_mno <> "高校" And tbl409(0).sch_status_mno <> "中学校" Then
 
                 Dim keikaNIS As Double
                 If Not zoutbl02(0).Isfam_birthdayNull Then
