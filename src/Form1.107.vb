@@ -18,6 +18,8 @@ Partial Public Class Form1
         ' Pending edits are saved before any read, so the rows read back below include the amount
         ' just entered.
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
+        Dim ele_total As Double
+        Double.TryParse(subinc_chi_edu_ele_school_val5.Text, ele_total)
         '子供の学校情報を読込、計算を行う
         Dim rows1 As moneyDataSet.eme_chi_edu_tbl4_5DataTable
         ' Each query here is read only through its first row. An empty result makes the (0) index
@@ -55,7 +57,7 @@ Partial Public Class Form1
             If rows1(0).sch_status_mno = "小学校" Then
                 If rows1(0).sch_status_grade <> 1 Then
                     'この学年に支払いをする第1学年時の費用を求める
-                    e_school_value_1st_grade = Math.Ceiling(CDbl(subinc_chi_edu_ele_school_val5.Text) / CDbl(edu_mst_rows(0).school_age - rows1(0).sch_status_grade + 1))
+                    e_school_value_1st_grade = Math.Ceiling(ele_total / CDbl(edu_mst_rows(0).school_age - rows1(0).sch_status_grade + 1))
                     e_school_value_2nd_grade = e_school_value_1st_grade
                 Else
                     Dim total_sch_age As Double
@@ -65,8 +67,8 @@ Partial Public Class Form1
                     ' entered amount by up to 1 per year.
                     total_sch_age = CDbl(edu_mst_rows(0).first_year_money + edu_mst_rows(0).next_year_money * (edu_mst_rows(0).school_age - 1))
                     'この学年に支払いをする第1学年時の費用
-                    e_school_value_1st_grade = Math.Ceiling(CDbl(subinc_chi_edu_ele_school_val5.Text) * CDbl(edu_mst_rows(0).first_year_money) / total_sch_age)
-                    e_school_value_2nd_grade = Math.Ceiling(CDbl(subinc_chi_edu_ele_school_val5.Text) * CDbl(edu_mst_rows(0).next_year_money) / total_sch_age)
+                    e_school_value_1st_grade = Math.Ceiling(ele_total * CDbl(edu_mst_rows(0).first_year_money) / total_sch_age)
+                    e_school_value_2nd_grade = Math.Ceiling(ele_total * CDbl(edu_mst_rows(0).next_year_money) / total_sch_age)
                 End If
             ElseIf rows1(0).sch_status_mno = "大学" Or rows1(0).sch_status_mno = "高校" Or rows1(0).sch_status_mno = "中学校" Then
                 ' A child already in a later stage pays nothing for elementary school, so all
@@ -79,8 +81,8 @@ Partial Public Class Form1
                 Dim total_sch_age As Double
                 total_sch_age = CDbl(edu_mst_rows(0).first_year_money + edu_mst_rows(0).next_year_money * (edu_mst_rows(0).school_age - 1))
                 'この学年に支払いをする第1学年時の費用
-                e_school_value_1st_grade = Math.Ceiling(CDbl(subinc_chi_edu_ele_school_val5.Text) * CDbl(edu_mst_rows(0).first_year_money) / total_sch_age)
-                e_school_value_2nd_grade = Math.Ceiling(CDbl(subinc_chi_edu_ele_school_val5.Text) * CDbl(edu_mst_rows(0).next_year_money) / total_sch_age)
+                e_school_value_1st_grade = Math.Ceiling(ele_total * CDbl(edu_mst_rows(0).first_year_money) / total_sch_age)
+                e_school_value_2nd_grade = Math.Ceiling(ele_total * CDbl(edu_mst_rows(0).next_year_money) / total_sch_age)
             End If
 
             Dim age As Double
