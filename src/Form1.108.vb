@@ -67,7 +67,7 @@ Partial Public Class Form1
             ' example, 100000 at 2% with exponent 2 gives 104040.
             Dim ele_val_pow As Double = 0
             ' Grade g fills the last 7 - g slots, and earlier slots are 0. A grade outside 1 to 6
-            ' leaves all slots at 0 unless the empty-status block below sets them.
+            ' leaves all slots at 0 unless the pre-school block below sets them.
             If eme_chi_edu_dt.Item(0).sch_status_grade = 6 Then
                 ele1_val = 0
                 ele1_upval = 0
@@ -174,9 +174,9 @@ Partial Public Class Form1
                 high4_val = mod_mid_val
                 high4_upval = mod_mid_val * (1 + edu_per / 100) ^ ele_val_pow
             End If
-            ' An empty status means the child has not started school. This block runs after the
-            ' grade blocks and overwrites every slot.
-            If eme_chi_edu_dt.Item(0).sch_status_mno = "" Then
+            ' An empty or pre-school status means the child has not started elementary school.
+            ' This block runs after the grade blocks and overwrites every slot.
+            If eme_chi_edu_dt.Item(0).sch_status_mno <> "小学校" And eme_chi_edu_dt.Item(0).sch_status_mno <> "大学" And eme_chi_edu_dt.Item(0).sch_status_mno <> "高校" And eme_chi_edu_dt.Item(0).sch_status_mno <> "中学校" Then
                 '年齢求める
                 Dim d7_age_yr As Double
                 Dim yr As Integer
