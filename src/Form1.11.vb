@@ -52,13 +52,16 @@ Partial Public Class Form1
         Dim first_year_val, next_year_val, kind1_val, kind2_val, kind3_val, kind4_val, loop_year_down, max_loop_year_down As Double
         ' With no master row, nothing is stored and no totals are recalculated.
         If edu_mst.Rows.Count > 0 Then  'データが取得出来ているならば
+            ' An empty or non-numeric entry counts as 0.
+            Dim mid_school_input As Double = 0
+            If IsNumeric(chi_edu_mid_school_val7.Text) Then mid_school_input = CDbl(chi_edu_mid_school_val7.Text)
             '一カ月分の額を設定
             If child_edu_tbl(0).sch_status_mno = "中学校" Then
                 If child_edu_tbl(0).sch_status_grade <> 1 Then
                     ' From grade 2 on, the entry is spread evenly over the years left, including
                     ' the current one. With school_age 3, grade 2 and 600,000 entered, that is
                     ' 300,000 per year. Ceiling rounds each share up to a whole amount.
-                    one_mon_val = Math.Ceiling(CDbl(chi_edu_mid_school_val7.Text) / Convert.ToDouble(edu_mst(0).school_age - child_edu_tbl(0).sch_status_grade + 1))
+                    one_mon_val = Math.Ceiling(mid_school_input / Convert.ToDouble(edu_mst(0).school_age - child_edu_tbl(0).sch_status_grade + 1))
                     first_year_risval1 = one_mon_val
                 Else
                     ' The master amounts only set the ratio between the first year and each later
@@ -66,8 +69,8 @@ Partial Public Class Form1
                     ' and school_age 3, total_money is 2,600,000, so an entry of 1,300,000 gives
                     ' 500,000 for the first year and 400,000 for each later year.
                     total_money = (Convert.ToDouble(edu_mst(0).first_year_money + (edu_mst(0).next_year_money * (edu_mst(0).school_age - 1))))
-                    one_mon_val = Math.Ceiling(CDbl(chi_edu_mid_school_val7.Text) * Convert.ToDouble(edu_mst(0).first_year_money) / total_money)
-                    first_year_risval1 = Math.Ceiling(CDbl(chi_edu_mid_school_val7.Text) * Convert.ToDouble(edu_mst(0).next_year_money) / total_money)
+                    one_mon_val = Math.Ceiling(mid_school_input * Convert.ToDouble(edu_mst(0).first_year_money) / total_money)
+                    first_year_risval1 = Math.Ceiling(mid_school_input * Convert.ToDouble(edu_mst(0).next_year_money) / total_money)
                 End If
             ElseIf child_edu_tbl(0).sch_status_mno = "大学" Or child_edu_tbl(0).sch_status_mno = "高校" Then
                 ' For a high school or university status, every year's value comes out as 0.
@@ -76,8 +79,8 @@ Partial Public Class Form1
             Else
                 ' Any other status uses the same first-year and later-year ratio as grade 1.
                 total_money = (Convert.ToDouble(edu_mst(0).first_year_money + (edu_mst(0).next_year_money * (edu_mst(0).school_age - 1))))
-                one_mon_val = Math.Ceiling(CDbl(chi_edu_mid_school_val7.Text) * Convert.ToDouble(edu_mst(0).first_year_money) / total_money)
-                first_year_risval1 = Math.Ceiling(CDbl(chi_edu_mid_school_val7.Text) * Convert.ToDouble(edu_mst(0).next_year_money) / total_money)
+                one_mon_val = Math.Ceiling(mid_school_input * Convert.ToDouble(edu_mst(0).first_year_money) / total_money)
+                first_year_risval1 = Math.Ceiling(mid_school_input * Convert.ToDouble(edu_mst(0).next_year_money) / total_money)
             End If
             'アップ額(1～6年目初期値設定)
             max_loop_year_down = 0
@@ -225,23 +228,26 @@ Partial Public Class Form1
 
         Dim first_year_val, next_year_val, kind1_val, kind2_val, kind3_val, kind4_val, loop_year_down, max_loop_year_down As Double
         If edu_mst.Rows.Count > 0 Then  'データが取得出来ているならば
+            ' An empty or non-numeric entry counts as 0.
+            Dim mid_school_input As Double = 0
+            If IsNumeric(chi_edu_mid_school_val8.Text) Then mid_school_input = CDbl(chi_edu_mid_school_val8.Text)
             '一カ月分の額を設定
             If child_edu_tbl(0).sch_status_mno = "中学校" Then
                 If child_edu_tbl(0).sch_status_grade <> 1 Then
-                    one_mon_val = Math.Ceiling(CDbl(chi_edu_mid_school_val8.Text) / Convert.ToDouble(edu_mst(0).school_age - child_edu_tbl(0).sch_status_grade + 1))
+                    one_mon_val = Math.Ceiling(mid_school_input / Convert.ToDouble(edu_mst(0).school_age - child_edu_tbl(0).sch_status_grade + 1))
                     first_year_risval1 = one_mon_val
                 Else
                     total_money = (Convert.ToDouble(edu_mst(0).first_year_money + (edu_mst(0).next_year_money * (edu_mst(0).school_age - 1))))
-                    one_mon_val = Math.Ceiling(CDbl(chi_edu_mid_school_val8.Text) * Convert.ToDouble(edu_mst(0).first_year_money) / total_money)
-                    first_year_risval1 = Math.Ceiling(CDbl(chi_edu_mid_school_val8.Text) * Convert.ToDouble(edu_mst(0).next_year_money) / total_money)
+                    one_mon_val = Math.Ceiling(mid_school_input * Convert.ToDouble(edu_mst(0).first_year_money) / total_money)
+                    first_year_risval1 = Math.Ceiling(mid_school_input * Convert.ToDouble(edu_mst(0).next_year_money) / total_money)
                 End If
             ElseIf child_edu_tbl(0).sch_status_mno = "大学" Or child_edu_tbl(0).sch_status_mno = "高校" Then
                 one_mon_val = 0
                 first_year_risval1 = one_mon_val
             Else
                 total_money = (Convert.ToDouble(edu_mst(0).first_year_money + (edu_mst(0).next_year_money * (edu_mst(0).school_age - 1))))
-                one_mon_val = Math.Ceiling(CDbl(chi_edu_mid_school_val8.Text) * Convert.ToDouble(edu_mst(0).first_year_money) / total_money)
-                first_year_risval1 = Math.Ceiling(CDbl(chi_edu_mid_school_val8.Text) * Convert.ToDouble(edu_mst(0).next_year_money) / total_money)
+                one_mon_val = Math.Ceiling(mid_school_input * Convert.ToDouble(edu_mst(0).first_year_money) / total_money)
+                first_year_risval1 = Math.Ceiling(mid_school_input * Convert.ToDouble(edu_mst(0).next_year_money) / total_money)
             End If
             'アップ額(1～6年目初期値設定)
             max_loop_year_down = 0
