@@ -21,6 +21,8 @@ Partial Public Class Form1
         ' bound row, so without this they would see the old value.
         Me.Eme_chi_edu_tbl4_4BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
+        Dim high_total As Double
+        Double.TryParse(subinc_chi_edu_high_school_val4.Text, high_total)
 
         Dim eme_chi_edu_tbl4_4Table As moneyDataSet.eme_chi_edu_tbl4_4DataTable
         ' This row and the others below are read at index 0, so a family and pattern with no
@@ -64,10 +66,9 @@ Partial Public Class Form1
             If eme_chi_edu_tbl4_4Table(0).sch_status_mno = "高校" Then
                 ' The child is already past the first high-school year, so the total is spread
                 ' evenly over the years left and rounded up. With a 3-year school in grade 2 and
-                ' 1,000,000 entered, 2 years remain at 500,000 each. CDbl throws on an empty or
-                ' non-numeric box.
+                ' 1,000,000 entered, 2 years remain at 500,000 each.
                 If eme_chi_edu_tbl4_4Table(0).sch_status_grade <> 1 Then
-                    high_school_fir_val = Math.Ceiling(CDbl(subinc_chi_edu_high_school_val4.Text) / _
+                    high_school_fir_val = Math.Ceiling(high_total / _
                                                     ((edu_mstTable(0).school_age - eme_chi_edu_tbl4_4Table(0).sch_status_grade) + 1))
                     high_school_nex_val = high_school_fir_val
                 Else
@@ -78,9 +79,9 @@ Partial Public Class Form1
                     ' values are not finite.
                     cal_suma = edu_mstTable(0).first_year_money + _
                         (edu_mstTable(0).next_year_money * (edu_mstTable(0).school_age - 1))
-                    high_school_fir_val = Math.Ceiling(CDbl(subinc_chi_edu_high_school_val4.Text) * _
+                    high_school_fir_val = Math.Ceiling(high_total * _
                     edu_mstTable(0).first_year_money / cal_suma)
-                    high_school_nex_val = Math.Ceiling(CDbl(subinc_chi_edu_high_school_val4.Text) * _
+                    high_school_nex_val = Math.Ceiling(high_total * _
                     edu_mstTable(0).next_year_money / cal_suma)
                 End If
             ElseIf eme_chi_edu_tbl4_4Table(0).sch_status_mno = "大学" Then
@@ -90,9 +91,9 @@ Partial Public Class Form1
             Else
                 cal_suma = edu_mstTable(0).first_year_money + _
                         (edu_mstTable(0).next_year_money * (edu_mstTable(0).school_age - 1))
-                high_school_fir_val = Math.Ceiling(CDbl(subinc_chi_edu_high_school_val4.Text) * _
+                high_school_fir_val = Math.Ceiling(high_total * _
                 edu_mstTable(0).first_year_money / cal_suma)
-                high_school_nex_val = Math.Ceiling(CDbl(subinc_chi_edu_high_school_val4.Text) * _
+                high_school_nex_val = Math.Ceiling(high_total * _
                 edu_mstTable(0).next_year_money / cal_suma)
             End If
 
@@ -137,9 +138,8 @@ Partial Public Class Form1
 
             ' This block must stay after the grade checks. It replaces whatever they set with
             ' amounts priced from the child's age.
-            If eme_chi_edu_tbl4_4Table(0).sch_status_mno = "" Or _
-            eme_chi_edu_tbl4_4Table(0).sch_status_mno = "小学校" Or _
-            eme_chi_edu_tbl4_4Table(0).sch_status_mno = "中学校" Then
+            If eme_chi_edu_tbl4_4Table(0).sch_status_mno <> "高校" And _
+            eme_chi_edu_tbl4_4Table(0).sch_status_mno <> "大学" Then
                 Dim year_ch As Double
                 If fam_stru_tblTable(0).Isfam_birthdayNull = False Then
                     Dim baby_val() As String
@@ -244,6 +244,8 @@ Partial Public Class Form1
         ' Save before re-reading, for the same reason as in the child-4 handler.
         Me.Eme_chi_edu_tbl4_5BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
+        Dim high_total As Double
+        Double.TryParse(subinc_chi_edu_high_school_val5.Text, high_total)
 
         Dim eme_chi_edu_tbl4_5Table As moneyDataSet.eme_chi_edu_tbl4_5DataTable
         eme_chi_edu_tbl4_5Table = eme_chi_edu_tbl4_5TableAdapter.GetData(plan_sel_family_no.Text, sel_fami_pat_no.Text)
@@ -280,7 +282,7 @@ Partial Public Class Form1
                 If eme_chi_edu_tbl4_5Table(0).sch_status_grade <> 1 Then
                     ' The total is spread evenly over the remaining years and rounded up, as for
                     ' child 4.
-                    high_school_fir_val = Math.Ceiling(CDbl(subinc_chi_edu_high_school_val5.Text) / _
+                    high_school_fir_val = Math.Ceiling(high_total / _
                                                     ((edu_mstTable(0).school_age - eme_chi_edu_tbl4_5Table(0).sch_status_grade) + 1))
                     high_school_nex_val = high_school_fir_val
                 Else
@@ -288,9 +290,9 @@ Partial Public Class Form1
                     ' child 4. The master amounts must not sum to zero.
                     cal_suma = edu_mstTable(0).first_year_money + _
                         (edu_mstTable(0).next_year_money * (edu_mstTable(0).school_age - 1))
-                    high_school_fir_val = Math.Ceiling(CDbl(subinc_chi_edu_high_school_val5.Text) * _
+                    high_school_fir_val = Math.Ceiling(high_total * _
                     edu_mstTable(0).first_year_money / cal_suma)
-                    high_school_nex_val = Math.Ceiling(CDbl(subinc_chi_edu_high_school_val5.Text) * _
+                    high_school_nex_val = Math.Ceiling(high_total * _
                     edu_mstTable(0).next_year_money / cal_suma)
                 End If
             ElseIf eme_chi_edu_tbl4_5Table(0).sch_status_mno = "大学" Then
@@ -299,9 +301,9 @@ Partial Public Class Form1
             Else
                 cal_suma = edu_mstTable(0).first_year_money + _
                         (edu_mstTable(0).next_year_money * (edu_mstTable(0).school_age - 1))
-                high_school_fir_val = Math.Ceiling(CDbl(subinc_chi_edu_high_school_val5.Text) * _
+                high_school_fir_val = Math.Ceiling(high_total * _
                 edu_mstTable(0).first_year_money / cal_suma)
-                high_school_nex_val = Math.Ceiling(CDbl(subinc_chi_edu_high_school_val5.Text) * _
+                high_school_nex_val = Math.Ceiling(high_total * _
                 edu_mstTable(0).next_year_money / cal_suma)
             End If
 
@@ -339,9 +341,8 @@ Partial Public Class Form1
             End If
 
             ' This block must stay after the grade checks, because it overwrites their results.
-            If eme_chi_edu_tbl4_5Table(0).sch_status_mno = "" Or _
-            eme_chi_edu_tbl4_5Table(0).sch_status_mno = "小学校" Or _
-            eme_chi_edu_tbl4_5Table(0).sch_status_mno = "中学校" Then
+            If eme_chi_edu_tbl4_5Table(0).sch_status_mno <> "高校" And _
+            eme_chi_edu_tbl4_5Table(0).sch_status_mno <> "大学" Then
                 Dim year_ch As Double
                 If fam_stru_tblTable(0).Isfam_birthdayNull = False Then
                     Dim baby_val() As String
