@@ -20,6 +20,9 @@ Partial Public Class Form1
         '更新データセットの内容を該当するデータベーステーブルへ更新します。
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
 
+        Dim high_total As Double
+        Double.TryParse(subinc_chi_edu_high_school_val6.Text, high_total)
+
         ' Each lookup below must return at least one row. Only the first row is read, and an empty
         ' result throws.
         Dim eme_chi_edu_tbl4_6DataTable As MoneyDataSet.eme_chi_edu_tbl4_6DataTable = Eme_chi_edu_tbl4_6TableAdapter.GetData(plan_sel_family_no.Text, sel_fami_pat_no.Text)
@@ -51,7 +54,7 @@ Partial Public Class Form1
                     ' over the remaining years, school_age - grade + 1. With school_age 3 and
                     ' grade 2, 1,000,001 gives 500,001 a year. Ceiling rounds up, so the years can
                     ' sum to slightly more than the entry.
-                    high_school_val1 = Math.Ceiling(subinc_chi_edu_high_school_val6.Text / CDbl(edu_mstDataTable.Item(0).school_age - eme_chi_edu_tbl4_6DataTable.Item(0).sch_status_grade + 1))
+                    high_school_val1 = Math.Ceiling(high_total / CDbl(edu_mstDataTable.Item(0).school_age - eme_chi_edu_tbl4_6DataTable.Item(0).sch_status_grade + 1))
                     high_school_val = high_school_val1
                 Else
                     ' Starting from the first year, the amount is split in proportion to the
@@ -59,8 +62,8 @@ Partial Public Class Form1
                     ' years give a total of 1,000, so 900,000 becomes 360,000 and then 270,000 a
                     ' year.
                     unv_school_val = edu_mstDataTable.Item(0).first_year_money + edu_mstDataTable.Item(0).next_year_money * (edu_mstDataTable.Item(0).school_age - 1)
-                    high_school_val1 = Math.Ceiling(subinc_chi_edu_high_school_val6.Text * CDbl(edu_mstDataTable.Item(0).first_year_money) / unv_school_val)
-                    high_school_val = Math.Ceiling(subinc_chi_edu_high_school_val6.Text * CDbl(edu_mstDataTable.Item(0).next_year_money) / unv_school_val)
+                    high_school_val1 = Math.Ceiling(high_total * CDbl(edu_mstDataTable.Item(0).first_year_money) / unv_school_val)
+                    high_school_val = Math.Ceiling(high_total * CDbl(edu_mstDataTable.Item(0).next_year_money) / unv_school_val)
                 End If
             ElseIf eme_chi_edu_tbl4_6DataTable.Item(0).sch_status_mno = "大学" Then
                 ' A child at university has no high-school cost left.
@@ -69,8 +72,8 @@ Partial Public Class Form1
             Else
                 ' Any other status gets the same proportional split.
                 unv_school_val = edu_mstDataTable.Item(0).first_year_money + edu_mstDataTable.Item(0).next_year_money * (edu_mstDataTable.Item(0).school_age - 1)
-                high_school_val1 = Math.Ceiling(subinc_chi_edu_high_school_val6.Text * CDbl(edu_mstDataTable.Item(0).first_year_money) / unv_school_val)
-                high_school_val = Math.Ceiling(subinc_chi_edu_high_school_val6.Text * CDbl(edu_mstDataTable.Item(0).next_year_money) / unv_school_val)
+                high_school_val1 = Math.Ceiling(high_total * CDbl(edu_mstDataTable.Item(0).first_year_money) / unv_school_val)
+                high_school_val = Math.Ceiling(high_total * CDbl(edu_mstDataTable.Item(0).next_year_money) / unv_school_val)
             End If
             Dim i As Double = 0
 
@@ -201,6 +204,9 @@ Partial Public Class Form1
         '更新データセットの内容を該当するデータベースデータベースへ更新します。
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
 
+        Dim high_total As Double
+        Double.TryParse(subinc_chi_edu_high_school_val7.Text, high_total)
+
         ' Each lookup must return at least one row, and only the first is used.
         Dim eme_chi_edu_tbl4_7DataTable As MoneyDataSet.eme_chi_edu_tbl4_7DataTable = Eme_chi_edu_tbl4_7TableAdapter.GetData(plan_sel_family_no.Text, sel_fami_pat_no.Text)
 
@@ -229,21 +235,21 @@ Partial Public Class Form1
                 If eme_chi_edu_tbl4_7DataTable.Item(0).sch_status_grade <> 1 Then
                     ' The amount is spread evenly over the remaining years, rounded up, as in the
                     ' other handler.
-                    high_school_val1 = Math.Ceiling(subinc_chi_edu_high_school_val7.Text / CDbl(edu_mstDataTable.Item(0).school_age - eme_chi_edu_tbl4_7DataTable.Item(0).sch_status_grade + 1))
+                    high_school_val1 = Math.Ceiling(high_total / CDbl(edu_mstDataTable.Item(0).school_age - eme_chi_edu_tbl4_7DataTable.Item(0).sch_status_grade + 1))
                     high_school_val = high_school_val1
                 Else
                     ' The amount is split in proportion to the first-year and later-year fees.
                     unv_school_val = edu_mstDataTable.Item(0).first_year_money + edu_mstDataTable.Item(0).next_year_money * (edu_mstDataTable.Item(0).school_age - 1)
-                    high_school_val1 = Math.Ceiling(subinc_chi_edu_high_school_val7.Text * CDbl(edu_mstDataTable.Item(0).first_year_money) / unv_school_val)
-                    high_school_val = Math.Ceiling(subinc_chi_edu_high_school_val7.Text * CDbl(edu_mstDataTable.Item(0).next_year_money) / unv_school_val)
+                    high_school_val1 = Math.Ceiling(high_total * CDbl(edu_mstDataTable.Item(0).first_year_money) / unv_school_val)
+                    high_school_val = Math.Ceiling(high_total * CDbl(edu_mstDataTable.Item(0).next_year_money) / unv_school_val)
                 End If
             ElseIf eme_chi_edu_tbl4_7DataTable.Item(0).sch_status_mno = "大学" Then
                 high_school_val1 = 0
                 high_school_val = high_school_val1
             Else
                 unv_school_val = edu_mstDataTable.Item(0).first_year_money + edu_mstDataTable.Item(0).next_year_money * (edu_mstDataTable.Item(0).school_age - 1)
-                high_school_val1 = Math.Ceiling(subinc_chi_edu_high_school_val7.Text * CDbl(edu_mstDataTable.Item(0).first_year_money) / unv_school_val)
-                high_school_val = Math.Ceiling(subinc_chi_edu_high_school_val7.Text * CDbl(edu_mstDataTable.Item(0).next_year_money) / unv_school_val)
+                high_school_val1 = Math.Ceiling(high_total * CDbl(edu_mstDataTable.Item(0).first_year_money) / unv_school_val)
+                high_school_val = Math.Ceiling(high_total * CDbl(edu_mstDataTable.Item(0).next_year_money) / unv_school_val)
             End If
             Dim i As Double = 0
 
