@@ -13,6 +13,8 @@ Partial Public Class Form1
         ' newly entered amount rather than the stored one.
         Eme_chi_edu_tbl4_4BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
+        Dim college_total As Double
+        Double.TryParse(subinc_chi_edu_college_school_val4.Text, college_total)
 
         Dim eme_chi_edu_4_4_ns As moneyDataSet.eme_chi_edu_tbl4_4DataTable
         ' Item(0) is read here and below, so a row must exist for this family and pattern number
@@ -89,19 +91,19 @@ Partial Public Class Form1
                             ayBT = (edu_msts.Item(0).first_year_money + edu_msts.Item(0).send_money) + (edu_msts.Item(0).next_year_money + edu_msts.Item(0).send_money) * (edu_msts.Item(0).school_age - 1)
                             ' Rounding each share up means the years can add up to slightly more
                             ' than the entered amount (172 + 3*143 = 601 in the example).
-                            first_sch_base = Math.Ceiling((subinc_chi_edu_college_school_val4.Text * (edu_msts.Item(0).first_year_money + edu_msts.Item(0).send_money)) / ayBT)
-                            next_sch_base = Math.Ceiling((subinc_chi_edu_college_school_val4.Text * (edu_msts.Item(0).next_year_money + edu_msts.Item(0).send_money) / ayBT))
+                            first_sch_base = Math.Ceiling((college_total * (edu_msts.Item(0).first_year_money + edu_msts.Item(0).send_money)) / ayBT)
+                            next_sch_base = Math.Ceiling((college_total * (edu_msts.Item(0).next_year_money + edu_msts.Item(0).send_money) / ayBT))
                         Else
                             ayBT = edu_msts.Item(0).first_year_money + edu_msts.Item(0).next_year_money * (edu_msts.Item(0).school_age - 1)
-                            first_sch_base = Math.Ceiling((subinc_chi_edu_college_school_val4.Text * edu_msts.Item(0).first_year_money) / ayBT)
-                            next_sch_base = Math.Ceiling((subinc_chi_edu_college_school_val4.Text * edu_msts.Item(0).next_year_money) / ayBT)
+                            first_sch_base = Math.Ceiling((college_total * edu_msts.Item(0).first_year_money) / ayBT)
+                            next_sch_base = Math.Ceiling((college_total * edu_msts.Item(0).next_year_money) / ayBT)
                         End If
                     Else
                         ' From the second grade on, the amount is split evenly over the remaining
                         ' years. For example, 600 over a 4-year course in grade 3 gives
                         ' ceil(600/2) = 300. If the grade is past school_age, both bases stay 0.
                         If edu_msts.Item(0).school_age >= eme_chi_edu_4_4_ns.Item(0).sch_status_grade Then
-                            first_sch_base = Math.Ceiling(subinc_chi_edu_college_school_val4.Text / (edu_msts.Item(0).school_age - (eme_chi_edu_4_4_ns.Item(0).sch_status_grade) + 1))
+                            first_sch_base = Math.Ceiling(college_total / (edu_msts.Item(0).school_age - (eme_chi_edu_4_4_ns.Item(0).sch_status_grade) + 1))
 
                             next_sch_base = first_sch_base
                         End If
@@ -109,12 +111,12 @@ Partial Public Class Form1
                 Else
                     If eme_chi_edu_4_4_ns.Item(0).area_mno = "仕送り" Then
                         ayBT = (edu_msts.Item(0).first_year_money + edu_msts.Item(0).send_money) + (edu_msts.Item(0).next_year_money + edu_msts.Item(0).send_money) * (edu_msts.Item(0).school_age - 1)
-                        first_sch_base = Math.Ceiling(subinc_chi_edu_college_school_val4.Text * (edu_msts.Item(0).first_year_money + edu_msts.Item(0).send_money) / ayBT)
-                        next_sch_base = Math.Ceiling(subinc_chi_edu_college_school_val4.Text * (edu_msts.Item(0).next_year_money + edu_msts.Item(0).send_money) / ayBT)
+                        first_sch_base = Math.Ceiling(college_total * (edu_msts.Item(0).first_year_money + edu_msts.Item(0).send_money) / ayBT)
+                        next_sch_base = Math.Ceiling(college_total * (edu_msts.Item(0).next_year_money + edu_msts.Item(0).send_money) / ayBT)
                     Else
                         ayBT = edu_msts.Item(0).first_year_money + edu_msts.Item(0).next_year_money * (edu_msts.Item(0).school_age - 1)
-                        first_sch_base = Math.Ceiling(subinc_chi_edu_college_school_val4.Text * edu_msts.Item(0).first_year_money / ayBT)
-                        next_sch_base = Math.Ceiling(subinc_chi_edu_college_school_val4.Text * edu_msts.Item(0).next_year_money / ayBT)
+                        first_sch_base = Math.Ceiling(college_total * edu_msts.Item(0).first_year_money / ayBT)
+                        next_sch_base = Math.Ceiling(college_total * edu_msts.Item(0).next_year_money / ayBT)
                     End If
                 End If
             End If
