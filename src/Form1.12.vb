@@ -84,7 +84,7 @@ Partial Public Class Form1
             End If
             ' For a child not yet in high school, this replaces whatever the grade blocks above
             ' set. The exponents become the years still to go instead of 0, 1 and 2.
-            If temp1_dt(0).sch_status_mno = "" Or temp1_dt(0).sch_status_mno = "小学校" Or temp1_dt(0).sch_status_mno = "中学校" Then
+            If temp1_dt(0).sch_status_mno <> "高校" And temp1_dt(0).sch_status_mno <> "大学" Then
                 If temp3_dt(0).Isfam_birthdayNull = False Then
                     Dim fam_birthday_ar() As String = Split(temp3_dt(0).fam_birthday, "/")
                     a = base_date_ar(0) - fam_birthday_ar(0)
@@ -198,7 +198,7 @@ Partial Public Class Form1
                 temp_val = temp_val + 1
                 out_val1y3 = out_val2 : out_val2y3 = (1 + (upper_per / 100)) ^ temp_val * out_val2
             End If
-            If temp1_dt(0).sch_status_mno = "" Or temp1_dt(0).sch_status_mno = "小学校" Or temp1_dt(0).sch_status_mno = "中学校" Then
+            If temp1_dt(0).sch_status_mno <> "高校" And temp1_dt(0).sch_status_mno <> "大学" Then
                 If temp3_dt(0).Isfam_birthdayNull = False Then
                     Dim fam_birthday_ar() As String = Split(temp3_dt(0).fam_birthday, "/")
                     a = base_date_ar(0) - fam_birthday_ar(0)
