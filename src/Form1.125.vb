@@ -35,10 +35,14 @@ Partial Public Class Form1
         app.DisplayAlerts = True
 
         Dim strName As String = book.Name.ToString
-        ' Polls every 500 ms until the workbook name reads empty, and DoEvents keeps this form
-        ' painting meanwhile.
+        ' Polls every 500 ms until the workbook name reads empty or can no longer be read, and
+        ' DoEvents keeps this form painting meanwhile.
         Do Until strName = ""
-            strName = book.Name.ToString
+            Try
+                strName = book.Name.ToString
+            Catch exClosed As Exception
+                strName = ""
+            End Try
             System.Windows.Forms.Application.DoEvents()
             Threading.Thread.Sleep(500)
         Loop
@@ -93,15 +97,20 @@ Partial Public Class Form1
 
             Dim strName As String = book.Name.ToString
             Do Until strName = ""
-                strName = book.Name.ToString
+                Try
+                    strName = book.Name.ToString
+                Catch exClosed As Exception
+                    strName = ""
+                End Try
                 System.Windows.Forms.Application.DoEvents()
                 Threading.Thread.Sleep(500)
             Loop
         Catch ex As Exception
-
+            prog.Close()
+            System.Windows.Forms.MessageBox.Show(ex.Message)
         Finally
 
-            ' Runs after the wait loop ends or after any error, which the empty Catch discards.
+            ' Runs after the wait loop ends or after any error, which the Catch reports.
             obj.ExcelKill()
         End Try
     End Sub
@@ -132,7 +141,11 @@ Partial Public Class Form1
 
         Dim strName As String = book.Name.ToString
         Do Until strName = ""
-            strName = book.Name.ToString
+            Try
+                strName = book.Name.ToString
+            Catch exClosed As Exception
+                strName = ""
+            End Try
             System.Windows.Forms.Application.DoEvents()
             Threading.Thread.Sleep(500)
         Loop
@@ -186,12 +199,17 @@ Partial Public Class Form1
 
             Dim strName As String = book.Name.ToString
             Do Until strName = ""
-                strName = book.Name.ToString
+                Try
+                    strName = book.Name.ToString
+                Catch exClosed As Exception
+                    strName = ""
+                End Try
                 System.Windows.Forms.Application.DoEvents()
                 Threading.Thread.Sleep(500)
             Loop
         Catch ex As Exception
-
+            prog.Close()
+            System.Windows.Forms.MessageBox.Show(ex.Message)
         Finally
             obj.ExcelKill()
         End Try
