@@ -47,9 +47,13 @@ Partial Public Class Form1
 
         Dim msg As String = book.Name.ToString
         ' Polls every 500 ms, with DoEvents keeping this form responsive, and does not return
-        ' until the book's Name reads empty.
+        ' until the book's Name reads empty or the book can no longer be read.
         Do Until msg = ""
-            msg = book.Name.ToString
+            Try
+                msg = book.Name.ToString
+            Catch comEx As System.Runtime.InteropServices.COMException
+                msg = ""
+            End Try
             System.Windows.Forms.Application.DoEvents()
             System.Threading.Thread.Sleep(500)
         Loop
@@ -155,9 +159,13 @@ Partial Public Class Form1
         xlsApp.DisplayAlerts = True
 
         Dim msg As String = book.Name.ToString
-        ' Blocks until the book's Name reads empty, polling every 500 ms.
+        ' Blocks until the book's Name reads empty or cannot be read, polling every 500 ms.
         Do Until msg = ""
-            msg = book.Name.ToString
+            Try
+                msg = book.Name.ToString
+            Catch comEx As System.Runtime.InteropServices.COMException
+                msg = ""
+            End Try
             System.Windows.Forms.Application.DoEvents()
             System.Threading.Thread.Sleep(500)
         Loop
@@ -211,11 +219,17 @@ Partial Public Class Form1
 
             Dim msg As String = books.Name.ToString
             Do Until msg = ""
-                msg = books.Name.ToString
+                Try
+                    msg = books.Name.ToString
+                Catch comEx As System.Runtime.InteropServices.COMException
+                    msg = ""
+                End Try
                 System.Windows.Forms.Application.DoEvents()
                 System.Threading.Thread.Sleep(500)
             Loop
         Catch ex As Exception
+            prog.Close()
+            MsgBox(ex.Message)
         Finally
             obj.ExcelKill()
         End Try
