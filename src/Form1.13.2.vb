@@ -25,26 +25,24 @@ Partial Public Class Form1
         If age_text <> "" Then
             Select Case e.ColumnIndex
                 Case 0
-                    ' Rows are matched by position: row i of tables is taken to be grid row i. The
-                    ' edited row is therefore skipped only while the grid shows the stored rows in
-                    ' the same order. The comparison is exact, and each matching row shows its own
-                    ' message box.
+                    ' Rows are matched by the id in cell 6, so the edited row's own stored row is
+                    ' skipped whatever order the grid shows. The comparison is exact, and each
+                    ' matching row shows its own message box.
                     For i As Integer = 0 To tables.Rows.Count - 1
-                        If i <> e.RowIndex Then
+                        If IsDBNull(dgv.Item(6, e.RowIndex).Value) OrElse dgv.Item(6, e.RowIndex).Value <> tables(i).id Then
                             If tables(i).Isfam_nameNull = False Then
                                 If age_text = tables(i).fam_name Then
                                     profile_family_datalist.Rows(e.RowIndex).ErrorText = "同じ名前がありますので変更してください。"
                                     MessageBox.Show("同じ名前がありますので変更してください。")
-                                    ' Setting e.Cancel only keeps the cell in edit mode. It does
-                                    ' not stop the steps after this loop, so the education updates
-                                    ' below still run for this row.
+                                    ' Setting e.Cancel keeps the cell in edit mode, and the
+                                    ' education updates below are then skipped for this row.
                                     e.Cancel = True
                                 End If
                             End If
                         End If
                     Next
 
-                    If Not IsDBNull(dgv.Item(1, e.RowIndex).Value) Then
+                    If Not e.Cancel AndAlso Not IsDBNull(dgv.Item(1, e.RowIndex).Value) Then
                         ' Only the relations 子供１ to 子供８ have education tables. The relation is
                         ' read from cell 1's committed Value. A birth date must also be present in
                         ' cell 2, or no update happens.
@@ -126,8 +124,8 @@ Partial Public Class Form1
                         If i <> e.RowIndex Then
                             If tables(i).Isrelation_mnoNull = False Then
                                 If age_text = tables(i).relation_mno Then
-                                    ' This uses the same positional matching as the name check,
-                                    ' and the relation text must match exactly.
+                                    ' This matches rows by position, and the relation text must
+                                    ' match exactly.
                                     profile_family_datalist.Rows(e.RowIndex).ErrorText = "同じ続柄は設定できません。"
                                     MessageBox.Show("同じ続柄は設定できません。")
                                     e.Cancel = True
@@ -239,7 +237,12 @@ Partial Public Class Form1
                         ' or the edit is undone.
                         e.Cancel = True
                     Else
-                        Dim age_date As Date = CDate(age_text)
+                        Dim age_date As Date
+                        If Not Date.TryParse(age_text, age_date) Then
+                            profile_family_datalist.Rows(e.RowIndex).ErrorText = "生年月日は、西暦で例：1974/02/03の形式で入れてください"
+                            MessageBox.Show("生年月日は、西暦で例：1974/02/03の形式で入れてください")
+                            e.Cancel = True
+                        End If
                     End If
 
                 Case 3 '性別
@@ -313,10 +316,11 @@ Partial Public Class Form1
                             End If
 
                         ElseIf dgv.Item(1, e.RowIndex).Value = "本人" Then
-                            ' For 本人, the income table receives this cell's committed Value, not
-                            ' age_text. During CellValidating that is the value from before this
-                            ' edit.
-                            All_income_tblTableAdapter.all_income1_age_up(dgv.Item(e.ColumnIndex, e.RowIndex).Value, plan_sel_family_no.Text, sel_fami_pat_no.Text)
+                            ' For 本人, the income table receives age_text when it is a whole number,
+                            ' because during CellValidating this cell's Value still holds the value
+                            ' from before this edit.
+                            Dim new_age As Integer
+                            If Integer.TryParse(age_text, new_age) Then All_income_tblTableAdapter.all_income1_age_up(new_age, plan_sel_family_no.Text, sel_fami_pat_no.Text)
                         End If
 
                     End If
