@@ -18,6 +18,8 @@ Partial Public Class Form1
     Private Sub chi_edu_high_school_val4_Validated(sender As Object, e As EventArgs) Handles chi_edu_high_school_val4.Validated
         Child_edu_tbl4BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
+        Dim high_amount As Double
+        Double.TryParse(chi_edu_high_school_val4.Text, high_amount)
 
         Dim aa As Decimal
         Dim bb As Double
@@ -79,7 +81,7 @@ Partial Public Class Form1
                 ' grade + 1. For example, 600000 with school_age 3 at grade 2 gives 300000 a year.
                 If (icry(0).sch_status_grade <> 1) Then
                     '1-2
-                    aa1 = Ceiling(CDbl(chi_edu_high_school_val4.Text) _
+                    aa1 = Ceiling(high_amount _
                / (CDbl(edu_unv(0).school_age - icry(0).sch_status_grade + 1)))
                     aa2 = aa1
                 Else
@@ -92,11 +94,11 @@ Partial Public Class Form1
                         edu_unv(0).next_year_money * (edu_unv(0).school_age - 1))
 
                     '1-1
-                    aa1 = Ceiling(CDbl(chi_edu_high_school_val4.Text) _
+                    aa1 = Ceiling(high_amount _
                * CDbl(edu_unv(0).first_year_money) / (numd))
                     ' Ceiling rounds each yearly share up, so the shares can add up to slightly
                     ' more than the entered cost.
-                    aa2 = Ceiling(CDbl(chi_edu_high_school_val4.Text) _
+                    aa2 = Ceiling(high_amount _
               * CDbl(edu_unv(0).next_year_money) / (numd))
 
                 End If
@@ -112,9 +114,9 @@ Partial Public Class Form1
                     edu_unv(0).next_year_money * (edu_unv(0).school_age - 1))
 
                 '1-1
-                aa1 = Ceiling(CDbl(chi_edu_high_school_val4.Text) _
+                aa1 = Ceiling(high_amount _
            * CDbl(edu_unv(0).first_year_money) / (numd))
-                aa2 = Ceiling(CDbl(chi_edu_high_school_val4.Text) _
+                aa2 = Ceiling(high_amount _
           * CDbl(edu_unv(0).next_year_money) / (numd))
             End If
             Dim j As Double
@@ -287,6 +289,8 @@ Partial Public Class Form1
     Private Sub chi_edu_high_school_val5_Validated(sender As Object, e As EventArgs) Handles chi_edu_high_school_val5.Validated
         Child_edu_tbl5BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
+        Dim high_amount As Double
+        Double.TryParse(chi_edu_high_school_val5.Text, high_amount)
 
         Dim aa As Decimal
         Dim bb As Double
@@ -340,7 +344,7 @@ Partial Public Class Form1
             If (icry(0).sch_status_mno = "高校") Then
                 If (icry(0).sch_status_grade <> 1) Then
                     '1-2
-                    aa1 = Ceiling(CDbl(chi_edu_high_school_val5.Text) _
+                    aa1 = Ceiling(high_amount _
                / (CDbl(edu_unv(0).school_age - icry(0).sch_status_grade + 1)))
                     aa2 = aa1
                 Else
@@ -351,9 +355,9 @@ Partial Public Class Form1
                         edu_unv(0).next_year_money * (edu_unv(0).school_age - 1))
 
                     '1-1
-                    aa1 = Ceiling(CDbl(chi_edu_high_school_val5.Text) _
+                    aa1 = Ceiling(high_amount _
                * CDbl(edu_unv(0).first_year_money) / (numd))
-                    aa2 = Ceiling(CDbl(chi_edu_high_school_val5.Text) _
+                    aa2 = Ceiling(high_amount _
               * CDbl(edu_unv(0).next_year_money) / (numd))
 
                 End If
@@ -367,9 +371,9 @@ Partial Public Class Form1
                     edu_unv(0).next_year_money * (edu_unv(0).school_age - 1))
 
                 '1-1
-                aa1 = Ceiling(CDbl(chi_edu_high_school_val5.Text) _
+                aa1 = Ceiling(high_amount _
            * CDbl(edu_unv(0).first_year_money) / (numd))
-                aa2 = Ceiling(CDbl(chi_edu_high_school_val5.Text) _
+                aa2 = Ceiling(high_amount _
           * CDbl(edu_unv(0).next_year_money) / (numd))
             End If
             Dim j As Double
