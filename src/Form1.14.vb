@@ -28,6 +28,8 @@ Partial Public Class Form1
 
 
         Dim val1, val2 As Double
+        Dim hs_cost As Double
+        Double.TryParse(chi_edu_high_school_val6.Text, hs_cost)
         ' The master row key is "高校" plus high_school_mno. With no match, nothing after the save
         ' runs.
         Dim sc_stg_six As String = "高校" & tb6(0).high_school_mno
@@ -37,8 +39,8 @@ Partial Public Class Form1
                 If tb6(0).sch_status_grade <> 1 Then
                     ' Already past the first year, so the entered cost is split evenly over the
                     ' years left. Example: school_age 3, grade 2, cost 100000 gives 2 years of
-                    ' 50000. An empty text box throws InvalidCastException here.
-                    val1 = Math.Ceiling(chi_edu_high_school_val6.Text / (ed_tb(0).school_age - tb6(0).sch_status_grade + 1))
+                    ' 50000. An empty or non-numeric entry counts as 0.
+                    val1 = Math.Ceiling(hs_cost / (ed_tb(0).school_age - tb6(0).sch_status_grade + 1))
                     val2 = val1
                 Else
                     Dim t As Double
@@ -47,9 +49,9 @@ Partial Public Class Form1
                     ' school_age 3 give t = 700000. A cost of 1000000 becomes 428572 and 285715
                     ' per later year. The total is 1000002, because each share is rounded up.
                     t = ed_tb(0).first_year_money + ed_tb(0).next_year_money * (ed_tb(0).school_age - 1)
-                    val1 = Math.Ceiling(chi_edu_high_school_val6.Text * ed_tb(0).first_year_money / t)
+                    val1 = Math.Ceiling(hs_cost * ed_tb(0).first_year_money / t)
 
-                    val2 = Math.Ceiling(chi_edu_high_school_val6.Text * ed_tb(0).next_year_money / t)
+                    val2 = Math.Ceiling(hs_cost * ed_tb(0).next_year_money / t)
                 End If
             Else
                 ' With "大学" status, high school is already over, so every yearly amount is zero.
@@ -59,9 +61,9 @@ Partial Public Class Form1
                 Else
                     Dim t As Double
                     t = ed_tb(0).first_year_money + ed_tb(0).next_year_money * (ed_tb(0).school_age - 1)
-                    val1 = Math.Ceiling(chi_edu_high_school_val6.Text * ed_tb(0).first_year_money / t)
+                    val1 = Math.Ceiling(hs_cost * ed_tb(0).first_year_money / t)
 
-                    val2 = Math.Ceiling(chi_edu_high_school_val6.Text * ed_tb(0).next_year_money / t)
+                    val2 = Math.Ceiling(hs_cost * ed_tb(0).next_year_money / t)
 
                 End If
             End If
@@ -195,23 +197,25 @@ Partial Public Class Form1
 
 
         Dim val1, val2 As Double
+        Dim hs_cost As Double
+        Double.TryParse(chi_edu_high_school_val7.Text, hs_cost)
         Dim sc_stg_six As String = "高校" & tb7(0).high_school_mno
         Dim ed_tb As moneyDataSet.edu_mstDataTable = Edu_mstTableAdapter.GetData(sc_stg_six)
         If ed_tb.Rows.Count > 0 Then
             If tb7(0).sch_status_mno = "高校" Then
                 If tb7(0).sch_status_grade <> 1 Then
-                    ' Even split over the remaining years. An empty text box throws
-                    ' InvalidCastException here.
-                    val1 = Math.Ceiling(chi_edu_high_school_val7.Text / (ed_tb(0).school_age - tb7(0).sch_status_grade + 1))
+                    ' Even split over the remaining years. An empty or non-numeric entry
+                    ' counts as 0.
+                    val1 = Math.Ceiling(hs_cost / (ed_tb(0).school_age - tb7(0).sch_status_grade + 1))
                     val2 = val1
                 Else
                     Dim t As Double
                     ' Weighted split by first_year_money and next_year_money. Each share is
                     ' rounded up, so the total can exceed the entered cost by a few units.
                     t = ed_tb(0).first_year_money + ed_tb(0).next_year_money * (ed_tb(0).school_age - 1)
-                    val1 = Math.Ceiling(chi_edu_high_school_val7.Text * ed_tb(0).first_year_money / t)
+                    val1 = Math.Ceiling(hs_cost * ed_tb(0).first_year_money / t)
 
-                    val2 = Math.Ceiling(chi_edu_high_school_val7.Text * ed_tb(0).next_year_money / t)
+                    val2 = Math.Ceiling(hs_cost * ed_tb(0).next_year_money / t)
                 End If
             Else
                 If tb7(0).sch_status_mno = "大学" Then
@@ -220,9 +224,9 @@ Partial Public Class Form1
                 Else
                     Dim t As Double
                     t = ed_tb(0).first_year_money + ed_tb(0).next_year_money * (ed_tb(0).school_age - 1)
-                    val1 = Math.Ceiling(chi_edu_high_school_val7.Text * ed_tb(0).first_year_money / t)
+                    val1 = Math.Ceiling(hs_cost * ed_tb(0).first_year_money / t)
 
-                    val2 = Math.Ceiling(chi_edu_high_school_val7.Text * ed_tb(0).next_year_money / t)
+                    val2 = Math.Ceiling(hs_cost * ed_tb(0).next_year_money / t)
                 End If
             End If
 
