@@ -254,6 +254,7 @@ Partial Public Class Form1
             ' This runs after the grade blocks and sets every slot they could set, under the same
             ' school_age tests. For a child not yet at university its values replace theirs.
             If child2_dt(0).sch_status_mno = "" Or _
+                child2_dt(0).sch_status_mno = "幼稚園" Or _
                 child2_dt(0).sch_status_mno = "小学校" Or _
                 child2_dt(0).sch_status_mno = "中学校" Or _
                 child2_dt(0).sch_status_mno = "高校" Then
