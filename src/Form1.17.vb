@@ -73,6 +73,8 @@ Partial Public Class Form1
                 z = 0 '入学時点の価値
                 v = z
             Else
+                Dim college_amount As Double
+                Double.TryParse(Me.chi_edu_college_school_val3.Text, college_amount)
                 If Child_edu_tbl3dt(0).sch_status_mno = "大学" Then
                     If Child_edu_tbl3dt(0).sch_status_grade <> 1 Then
                         If edu_mstdt(0).school_age >= Child_edu_tbl3dt(0).sch_status_grade Then
@@ -80,7 +82,7 @@ Partial Public Class Form1
                             ' the remaining years, rounded up. For example, 2,000,000 with
                             ' school_age 4 and grade 2 gives 666,667 per year. If the grade
                             ' exceeds school_age, z and v stay 0.
-                            z = Math.Ceiling((CDbl((Me.chi_edu_college_school_val3.Text))) / CDbl(((edu_mstdt(0).school_age - Child_edu_tbl3dt(0).sch_status_grade) + 1))) '入学時点の作表用価値
+                            z = Math.Ceiling(college_amount / CDbl(((edu_mstdt(0).school_age - Child_edu_tbl3dt(0).sch_status_grade) + 1))) '入学時点の作表用価値
                             v = z
                         End If
                     Else
@@ -91,23 +93,23 @@ Partial Public Class Form1
                             ' 3,400,000 splits into z 1,000,000 and v 800,000. Ceiling can make
                             ' the parts total slightly more than the entry.
                             x = CDbl((edu_mstdt(0).first_year_money + edu_mstdt(0).send_money) + ((edu_mstdt(0).next_year_money + edu_mstdt(0).send_money) * (edu_mstdt(0).school_age - 1)))
-                            z = Math.Ceiling(CDbl(Me.chi_edu_college_school_val3.Text) * (CDbl(edu_mstdt(0).first_year_money + edu_mstdt(0).send_money)) / x)
-                            v = Math.Ceiling(CDbl(Me.chi_edu_college_school_val3.Text) * (CDbl(edu_mstdt(0).next_year_money + edu_mstdt(0).send_money)) / x)
+                            z = Math.Ceiling(college_amount * (CDbl(edu_mstdt(0).first_year_money + edu_mstdt(0).send_money)) / x)
+                            v = Math.Ceiling(college_amount * (CDbl(edu_mstdt(0).next_year_money + edu_mstdt(0).send_money)) / x)
                         Else
                             x = CDbl(edu_mstdt(0).first_year_money + (edu_mstdt(0).next_year_money * (edu_mstdt(0).school_age - 1)))
-                            z = Math.Ceiling((CDbl(Me.chi_edu_college_school_val3.Text)) * CDbl(edu_mstdt(0).first_year_money) / x)
-                            v = Math.Ceiling((CDbl(Me.chi_edu_college_school_val3.Text)) * CDbl(edu_mstdt(0).next_year_money) / x)
+                            z = Math.Ceiling(college_amount * CDbl(edu_mstdt(0).first_year_money) / x)
+                            v = Math.Ceiling(college_amount * CDbl(edu_mstdt(0).next_year_money) / x)
                         End If
                     End If
                 Else
                     If Child_edu_tbl3dt(0).area_mno = "仕送り" Then
                         x = CDbl((edu_mstdt(0).first_year_money + edu_mstdt(0).send_money) + ((edu_mstdt(0).next_year_money + edu_mstdt(0).send_money) * (edu_mstdt(0).school_age - 1)))
-                        z = Math.Ceiling((CDbl(Me.chi_edu_college_school_val3.Text)) * (CDbl(edu_mstdt(0).first_year_money + edu_mstdt(0).send_money)) / x)
-                        v = Math.Ceiling((CDbl(Me.chi_edu_college_school_val3.Text)) * (CDbl(edu_mstdt(0).next_year_money + edu_mstdt(0).send_money)) / x)
+                        z = Math.Ceiling(college_amount * (CDbl(edu_mstdt(0).first_year_money + edu_mstdt(0).send_money)) / x)
+                        v = Math.Ceiling(college_amount * (CDbl(edu_mstdt(0).next_year_money + edu_mstdt(0).send_money)) / x)
                     Else
                         x = CDbl(edu_mstdt(0).first_year_money + (edu_mstdt(0).next_year_money * (edu_mstdt(0).school_age - 1)))
-                        z = Math.Ceiling((CDbl(Me.chi_edu_college_school_val3.Text)) * CDbl(edu_mstdt(0).first_year_money) / x)
-                        v = Math.Ceiling((CDbl(Me.chi_edu_college_school_val3.Text)) * (CDbl(edu_mstdt(0).next_year_money)) / x)
+                        z = Math.Ceiling(college_amount * CDbl(edu_mstdt(0).first_year_money) / x)
+                        v = Math.Ceiling(college_amount * (CDbl(edu_mstdt(0).next_year_money)) / x)
                     End If
                 End If
 
