@@ -18,6 +18,8 @@ Partial Public Class Form1
         obj.ExcelKill()
         Dim obj_xls As Object
         obj_xls = CreateObject("Excel.Application")
+        Dim reportSaved As Boolean = False
+        Try
         Dim xlBook As Excel.Workbooks
         xlBook = obj_xls.Workbooks
 
@@ -43,7 +45,6 @@ Partial Public Class Form1
         ' Excel is shown before the cells are filled, so the user may see the values appear.
         obj_xls.Visible = True
 
-        Try
             Dim emergency_Value As Integer
             Dim down_payment As Integer, interest_rate As Decimal, agree_year As Integer
             Dim monty_dataSet_house As moneyDataSet.house_tblDataTable
@@ -64,6 +65,7 @@ Partial Public Class Form1
             ' off so no overwrite prompt stops the run, then turned back on.
             obj_xls.DisplayAlerts = False
             xlSht.SaveAs(outfile)
+            reportSaved = True
             obj_xls.DisplayAlerts = True
 
             Dim str As String
@@ -80,6 +82,9 @@ Partial Public Class Form1
 
         Catch ex As Exception
             '無法正常存取指定的儲存格
+            If Not reportSaved Then
+                MessageBox.Show(ex.Message)
+            End If
         Finally
             obj.ExcelKill()
         End Try
@@ -94,6 +99,8 @@ Partial Public Class Form1
         obj.ExcelKill()
         Dim obj_xls As Object
         obj_xls = CreateObject("Excel.Application")
+        Dim reportSaved As Boolean = False
+        Try
         Dim xlBook As Excel.Workbooks
         xlBook = obj_xls.Workbooks
 
@@ -116,7 +123,6 @@ Partial Public Class Form1
         xlSht = DirectCast(xlSheets.Item(1), Excel.Worksheet)
         obj_xls.Visible = True
 
-        Try
             Dim emergency_Value As Integer
             Dim down_payment As Integer, interest_rate As Decimal, agree_year As Integer
             Dim monty_dataSet_house As moneyDataSet.eme_house_tblDataTable
@@ -135,6 +141,7 @@ Partial Public Class Form1
 
             obj_xls.DisplayAlerts = False
             xlSht.SaveAs(outfile)
+            reportSaved = True
             obj_xls.DisplayAlerts = True
 
             Dim str As String
@@ -148,6 +155,9 @@ Partial Public Class Form1
 
         Catch ex As Exception
             '無法正常存取指定的儲存格
+            If Not reportSaved Then
+                MessageBox.Show(ex.Message)
+            End If
         Finally
             obj.ExcelKill()
         End Try
