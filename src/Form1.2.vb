@@ -391,6 +391,8 @@ Partial Public Class Form1
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "エラー", MessageBoxButtons.OK)
+        Finally
+            process.Dispose()
         End Try
     End Sub
 
@@ -420,6 +422,8 @@ Partial Public Class Form1
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "エラー", MessageBoxButtons.OK)
+        Finally
+            process.Dispose()
         End Try
     End Sub
 
@@ -449,6 +453,8 @@ Partial Public Class Form1
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "エラー", MessageBoxButtons.OK)
+        Finally
+            process.Dispose()
         End Try
     End Sub
 
@@ -478,6 +484,8 @@ Partial Public Class Form1
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "エラー", MessageBoxButtons.OK)
+        Finally
+            process.Dispose()
         End Try
     End Sub
 
@@ -507,6 +515,8 @@ Partial Public Class Form1
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "エラー", MessageBoxButtons.OK)
+        Finally
+            process.Dispose()
         End Try
     End Sub
 
@@ -536,6 +546,8 @@ Partial Public Class Form1
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "エラー", MessageBoxButtons.OK)
+        Finally
+            process.Dispose()
         End Try
     End Sub
 
@@ -565,6 +577,8 @@ Partial Public Class Form1
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "エラー", MessageBoxButtons.OK)
+        Finally
+            process.Dispose()
         End Try
     End Sub
 
