@@ -275,7 +275,7 @@ Partial Public Class Form1
             ' For a child not yet at university, this runs after the grade blocks and overwrites
             ' the columns they set. It follows the same year rules, but the exponent starts at the
             ' years until entry instead of 0.
-            If chi_tbl(0).sch_status_mno = "" Or chi_tbl(0).sch_status_mno = "小学校" Or chi_tbl(0).sch_status_mno = "中学校" Or chi_tbl(0).sch_status_mno = "高校" Then
+            If chi_tbl(0).sch_status_mno <> "大学" Then
                 Dim cn_val1, cn_val2, diff_y1 As Double
                 If Not fam_stru_tbl(0).Isfam_birthdayNull Then
                     Dim str1 = fam_stru_tbl(0).fam_birthday
