@@ -202,9 +202,9 @@ Partial Public Class Form1
                 ele6 = ele2_school_val
                 ele6_upval = (1 + educationup / 100) ^ p * ele2_school_val 'res + 1 grade
             End If
-            ' This runs after the grade branches, so for an empty status its values replace any
-            ' set above.
-            If child_edu_tbl3DT(0).sch_status_mno = "" Then
+            ' This runs after the grade branches, so for an empty or pre-school status its values
+            ' replace any set above.
+            If child_edu_tbl3DT(0).sch_status_mno <> "小学校" And child_edu_tbl3DT(0).sch_status_mno <> "中学校" And child_edu_tbl3DT(0).sch_status_mno <> "高校" And child_edu_tbl3DT(0).sch_status_mno <> "大学" Then
                 Dim psy, pke As Double
 
                 ' psy becomes the child's school-year age at the base date. Because the year turns
