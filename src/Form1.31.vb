@@ -74,7 +74,7 @@ Partial Public Class Form1
             ' 3/8 year 5 and 1/2 year 6. The lower number holds the base amount and the higher the
             ' inflated one. Years already passed are zeroed. The current grade uses lp = 0, and
             ' each later year adds one power.
-            If educat_pers_data(0).sch_status_grade = 6 Then
+            If educat_pers_data(0).sch_status_mno = "小学校" And educat_pers_data(0).sch_status_grade = 6 Then
                 base_ele_val7 = 0
                 base_ele_val12 = 0
                 base_ele_val6 = 0
@@ -89,7 +89,7 @@ Partial Public Class Form1
                 base_ele_val1 = n20_upval
                 base_ele_val2 = (1 + educat_up_per / 100) ^ lp * n20_upval
             End If
-            If educat_pers_data(0).sch_status_grade = 5 Then
+            If educat_pers_data(0).sch_status_mno = "小学校" And educat_pers_data(0).sch_status_grade = 5 Then
                 base_ele_val7 = 0
                 base_ele_val12 = 0
                 base_ele_val6 = 0
@@ -106,7 +106,7 @@ Partial Public Class Form1
                 base_ele_val2 = (1 + educat_up_per / 100) ^ lp * n20_upval
             End If
 
-            If educat_pers_data(0).sch_status_grade = 4 Then
+            If educat_pers_data(0).sch_status_mno = "小学校" And educat_pers_data(0).sch_status_grade = 4 Then
                 base_ele_val7 = 0
                 base_ele_val12 = 0
                 base_ele_val6 = 0
@@ -123,7 +123,7 @@ Partial Public Class Form1
                 base_ele_val1 = n20_upval
                 base_ele_val2 = (1 + educat_up_per / 100) ^ lp * n20_upval
             End If
-            If educat_pers_data(0).sch_status_grade = 3 Then
+            If educat_pers_data(0).sch_status_mno = "小学校" And educat_pers_data(0).sch_status_grade = 3 Then
                 base_ele_val7 = 0
                 base_ele_val12 = 0
                 base_ele_val6 = 0
@@ -141,7 +141,7 @@ Partial Public Class Form1
                 base_ele_val1 = n20_upval
                 base_ele_val2 = (1 + educat_up_per / 100) ^ lp * n20_upval
             End If
-            If educat_pers_data(0).sch_status_grade = 2 Then
+            If educat_pers_data(0).sch_status_mno = "小学校" And educat_pers_data(0).sch_status_grade = 2 Then
                 base_ele_val7 = 0
                 base_ele_val12 = 0
                 lp = lp
@@ -161,7 +161,7 @@ Partial Public Class Form1
                 base_ele_val2 = (1 + educat_up_per / 100) ^ lp * n20_upval
             End If
             ' Only first grade uses n20_val for year 1. Every other year uses n20_upval.
-            If educat_pers_data(0).sch_status_grade = 1 Then
+            If educat_pers_data(0).sch_status_mno = "小学校" And educat_pers_data(0).sch_status_grade = 1 Then
                 lp = lp
                 base_ele_val7 = n20_val
                 base_ele_val12 = (1 + educat_up_per / 100) ^ lp * n20_val
@@ -181,9 +181,9 @@ Partial Public Class Form1
                 base_ele_val1 = n20_upval
                 base_ele_val2 = (1 + educat_up_per / 100) ^ lp * n20_upval
             End If
-            ' Not yet in school. Entry is lp2 years away, and that many years of inflation apply
-            ' to year 1.
-            If educat_pers_data(0).sch_status_mno = "" Then
+            ' Not yet in elementary school. Entry is lp2 years away, and that many years of
+            ' inflation apply to year 1.
+            If educat_pers_data(0).sch_status_mno <> "小学校" And educat_pers_data(0).sch_status_mno <> "大学" And educat_pers_data(0).sch_status_mno <> "高校" And educat_pers_data(0).sch_status_mno <> "中学校" Then
                 ' If no birthday is stored, base_year stays at its default of 0.
                 If ltc_care_tbl(0).Isfam_birthdayNull = False Then
                     Dim base_birth_ar() As String
