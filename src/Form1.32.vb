@@ -48,6 +48,10 @@ Partial Public Class Form1
         Dim year_div_pay As Double
         Dim year_div_pay2 As Double
         Dim pay_i_sum As Double
+        Dim ele_school_val As Double = 0
+        If IsNumeric(maineme_chi_edu_ele_school_val4.Text) Then
+            ele_school_val = CDbl(maineme_chi_edu_ele_school_val4.Text)
+        End If
 
 
         Dim edu_mst_name As String
@@ -64,8 +68,8 @@ Partial Public Class Form1
                     ' the remaining years, including the current one. For example, 600000 at grade
                     ' 4 with school_age 6 gives 3 years of 200000 each. Ceiling rounds each year
                     ' up, so the years can sum to more than the entry. Text that is not numeric
-                    ' throws here.
-                    year_div_pay = Math.Ceiling(maineme_chi_edu_ele_school_val4.Text / (CType(edu_mst_dt(0).school_age, Decimal) - eme_chi_edu_tbl1_4_dt(0).sch_status_grade + 1))
+                    ' counts as 0.
+                    year_div_pay = Math.Ceiling(ele_school_val / (CType(edu_mst_dt(0).school_age, Decimal) - eme_chi_edu_tbl1_4_dt(0).sch_status_grade + 1))
                     year_div_pay2 = year_div_pay
                 Else
                     ' For a first-grader, or a child not yet at school, the cost is split in the
@@ -73,16 +77,16 @@ Partial Public Class Form1
                     ' next 100000 and school_age 6, pay_total is 650000. An entry of 650000 then
                     ' gives 150000 for the first year and 100000 for each later year.
                     pay_total = edu_mst_dt(0).first_year_money + (edu_mst_dt(0).next_year_money * (edu_mst_dt(0).school_age - 1))
-                    year_div_pay = Math.Ceiling(maineme_chi_edu_ele_school_val4.Text * edu_mst_dt(0).first_year_money / pay_total)
-                    year_div_pay2 = Math.Ceiling(maineme_chi_edu_ele_school_val4.Text * edu_mst_dt(0).next_year_money / pay_total)
+                    year_div_pay = Math.Ceiling(ele_school_val * edu_mst_dt(0).first_year_money / pay_total)
+                    year_div_pay2 = Math.Ceiling(ele_school_val * edu_mst_dt(0).next_year_money / pay_total)
                 End If
             ElseIf eme_chi_edu_tbl1_4_dt(0).sch_status_mno = "大学" Or eme_chi_edu_tbl1_4_dt(0).sch_status_mno = "高校" Or eme_chi_edu_tbl1_4_dt(0).sch_status_mno = "中学校" Then
                 year_div_pay = 0
                 year_div_pay2 = year_div_pay
             Else
                 pay_total = edu_mst_dt(0).first_year_money + (edu_mst_dt(0).next_year_money * (edu_mst_dt(0).school_age - 1))
-                year_div_pay = Math.Ceiling(maineme_chi_edu_ele_school_val4.Text * edu_mst_dt(0).first_year_money / pay_total)
-                year_div_pay2 = Math.Ceiling(maineme_chi_edu_ele_school_val4.Text * edu_mst_dt(0).next_year_money / pay_total)
+                year_div_pay = Math.Ceiling(ele_school_val * edu_mst_dt(0).first_year_money / pay_total)
+                year_div_pay2 = Math.Ceiling(ele_school_val * edu_mst_dt(0).next_year_money / pay_total)
             End If
 
             ' This is the exponent for the first year still to pay. Because it is 0, that year
