@@ -13,6 +13,8 @@ Partial Public Class Form1
     Private Sub maineme_chi_edu_mid_school_val3_Validated(sender As Object, e As EventArgs) Handles maineme_chi_edu_mid_school_val3.Validated
         Me.Eme_chi_edu_tbl1_3BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
+        Dim mid_school_val As Double
+        Double.TryParse(maineme_chi_edu_mid_school_val3.Text, mid_school_val)
         Dim tbl2db As moneyDataSet.eme_chi_edu_tbl1_3DataTable
         'テーブルeme_chi_edu_tbl1_3を開く
         tbl2db = Eme_chi_edu_tbl1_3TableAdapter.GetData(CInt(Me.plan_sel_family_no.Text), CInt(Me.sel_fami_pat_no.Text))
@@ -44,7 +46,7 @@ Partial Public Class Form1
                     ' Mid-course, the entered total is split evenly over the years left, and each
                     ' share is rounded up. Example: school_age 3, grade 2, total 100001 gives 2
                     ' years at 50001 each.
-                    valcala = Math.Ceiling(CDbl(maineme_chi_edu_mid_school_val3.Text) / (mid_chi_dbtbl3(0).school_age - tbl2db(0).sch_status_grade + 1))
+                    valcala = Math.Ceiling(mid_school_val / (mid_chi_dbtbl3(0).school_age - tbl2db(0).sch_status_grade + 1))
                     valcalb = valcala
                 Else
                     ' From the first year, the total is split by the master's first-year and
@@ -52,8 +54,8 @@ Partial Public Class Form1
                     ' valtotal3 400, so a total of 80000 becomes 40000 then 20000. Rounding up can
                     ' push the sum of the shares slightly above the total.
                     valtotal3 = mid_chi_dbtbl3(0).first_year_money + (mid_chi_dbtbl3(0).next_year_money * (mid_chi_dbtbl3(0).school_age - 1))
-                    valcala = Math.Ceiling((CDbl(maineme_chi_edu_mid_school_val3.Text) * mid_chi_dbtbl3(0).first_year_money) / valtotal3)
-                    valcalb = Math.Ceiling((CDbl(maineme_chi_edu_mid_school_val3.Text) * mid_chi_dbtbl3(0).next_year_money) / valtotal3)
+                    valcala = Math.Ceiling((mid_school_val * mid_chi_dbtbl3(0).first_year_money) / valtotal3)
+                    valcalb = Math.Ceiling((mid_school_val * mid_chi_dbtbl3(0).next_year_money) / valtotal3)
                 End If
             ElseIf tbl2db(0).sch_status_mno = "大学" Or tbl2db(0).sch_status_mno = "高校" Then
                 ' Middle school is already over, so every yearly amount is 0.
@@ -61,8 +63,8 @@ Partial Public Class Form1
                 valcalb = valcala
             Else
                 valtotal3 = mid_chi_dbtbl3(0).first_year_money + (mid_chi_dbtbl3(0).next_year_money * (mid_chi_dbtbl3(0).school_age - 1))
-                valcala = Math.Ceiling((CDbl(maineme_chi_edu_mid_school_val3.Text) * mid_chi_dbtbl3(0).first_year_money) / valtotal3)
-                valcalb = Math.Ceiling((CDbl(maineme_chi_edu_mid_school_val3.Text) * mid_chi_dbtbl3(0).next_year_money) / valtotal3)
+                valcala = Math.Ceiling((mid_school_val * mid_chi_dbtbl3(0).first_year_money) / valtotal3)
+                valcalb = Math.Ceiling((mid_school_val * mid_chi_dbtbl3(0).next_year_money) / valtotal3)
             End If
 
             ' yeari3 is the number of years from the base date. It is the exponent for inflation.
