@@ -25,6 +25,8 @@ Partial Public Class Form1
         ' The edited amount has to be written before it is read back below. Without this, chiDT
         ' and updateDT would still hold the old figures.
         TableAdapterManager.UpdateAll(Me.MoneyDataSet)
+        Dim high_school_val As Double
+        Double.TryParse(maineme_chi_edu_high_school_val2.Text, high_school_val)
 
         '追加した結果から値をまた取得し，更新をかける
         Dim chiDT As moneyDataSet.eme_chi_edu_tbl1_2DataTable
@@ -62,7 +64,7 @@ Partial Public Class Form1
                     ' Past the first year, the entered amount is spread evenly over the years
                     ' left. Example: school_age 3, grade 2, input 900000 gives 450000 a year.
                     ' Grade 3 divides by 1.
-                    high_school_price = Ceiling(CDbl(maineme_chi_edu_high_school_val2.Text) / CDbl(edu_mstDT(0).school_age - chiDT(0).sch_status_grade + 1))
+                    high_school_price = Ceiling(high_school_val / CDbl(edu_mstDT(0).school_age - chiDT(0).sch_status_grade + 1))
                     high_school_next_price = high_school_price
                 Else
                     ' Splits the entered total in the master's first-year to later-year ratio.
@@ -71,8 +73,8 @@ Partial Public Class Form1
                     Dim dsp As Double = CDbl(edu_mstDT(0).first_year_money + edu_mstDT(0).next_year_money * (edu_mstDT(0).school_age - 1))
                     ' Ceiling rounds each yearly part up, so the parts can add up to slightly more
                     ' than the entered amount.
-                    high_school_price = Ceiling(CDbl(maineme_chi_edu_high_school_val2.Text) * CDbl(edu_mstDT(0).first_year_money) / dsp)
-                    high_school_next_price = Ceiling(CDbl(maineme_chi_edu_high_school_val2.Text) * CDbl(edu_mstDT(0).next_year_money) / dsp)
+                    high_school_price = Ceiling(high_school_val * CDbl(edu_mstDT(0).first_year_money) / dsp)
+                    high_school_next_price = Ceiling(high_school_val * CDbl(edu_mstDT(0).next_year_money) / dsp)
                 End If
 
             ElseIf chiDT(0).sch_status_mno = "大学" Then
@@ -83,8 +85,8 @@ Partial Public Class Form1
                 ' Any other status, including the ones handled below, uses the same ratio split as
                 ' a first-year high-school student.
                 Dim dsp1 As Double = CDbl(edu_mstDT(0).first_year_money + edu_mstDT(0).next_year_money * (edu_mstDT(0).school_age - 1))
-                high_school_price = Ceiling(CDbl(maineme_chi_edu_high_school_val2.Text) * CDbl(edu_mstDT(0).first_year_money) / dsp1)
-                high_school_next_price = Ceiling(CDbl(maineme_chi_edu_high_school_val2.Text) * CDbl(edu_mstDT(0).next_year_money) / dsp1)
+                high_school_price = Ceiling(high_school_val * CDbl(edu_mstDT(0).first_year_money) / dsp1)
+                high_school_next_price = Ceiling(high_school_val * CDbl(edu_mstDT(0).next_year_money) / dsp1)
             End If
             Dim increase_year As Double = 0
             Dim high1_upval, high2_upval, high3_upval, high1_val, high2_val, high3_val As Double
@@ -222,6 +224,8 @@ Partial Public Class Form1
 
         Eme_chi_edu_tbl1_3BindingSource.EndEdit()
         TableAdapterManager.UpdateAll(Me.MoneyDataSet)
+        Dim high_school_val As Double
+        Double.TryParse(maineme_chi_edu_high_school_val3.Text, high_school_val)
 
         '追加した結果から値をまた取得し，更新をかける
         Dim chiDT As moneyDataSet.eme_chi_edu_tbl1_3DataTable
@@ -248,12 +252,12 @@ Partial Public Class Form1
             '年の教育費
             If chiDT(0).sch_status_mno = "高校" Then
                 If chiDT(0).sch_status_grade <> 1 Then
-                    high_school_price = Ceiling(CDbl(maineme_chi_edu_high_school_val3.Text) / CDbl(edu_mstDT(0).school_age - chiDT(0).sch_status_grade + 1))
+                    high_school_price = Ceiling(high_school_val / CDbl(edu_mstDT(0).school_age - chiDT(0).sch_status_grade + 1))
                     high_school_next_price = high_school_price
                 Else
                     Dim dsp As Double = CDbl(edu_mstDT(0).first_year_money + edu_mstDT(0).next_year_money * (edu_mstDT(0).school_age - 1))
-                    high_school_price = Ceiling(CDbl(maineme_chi_edu_high_school_val3.Text) * CDbl(edu_mstDT(0).first_year_money) / dsp)
-                    high_school_next_price = Ceiling(CDbl(maineme_chi_edu_high_school_val3.Text) * CDbl(edu_mstDT(0).next_year_money) / dsp)
+                    high_school_price = Ceiling(high_school_val * CDbl(edu_mstDT(0).first_year_money) / dsp)
+                    high_school_next_price = Ceiling(high_school_val * CDbl(edu_mstDT(0).next_year_money) / dsp)
                 End If
 
             ElseIf chiDT(0).sch_status_mno = "大学" Then
@@ -261,8 +265,8 @@ Partial Public Class Form1
                 high_school_next_price = high_school_price
             Else
                 Dim dsp1 As Double = CDbl(edu_mstDT(0).first_year_money + edu_mstDT(0).next_year_money * (edu_mstDT(0).school_age - 1))
-                high_school_price = Ceiling(CDbl(maineme_chi_edu_high_school_val3.Text) * CDbl(edu_mstDT(0).first_year_money) / dsp1)
-                high_school_next_price = Ceiling(CDbl(maineme_chi_edu_high_school_val3.Text) * CDbl(edu_mstDT(0).next_year_money) / dsp1)
+                high_school_price = Ceiling(high_school_val * CDbl(edu_mstDT(0).first_year_money) / dsp1)
+                high_school_next_price = Ceiling(high_school_val * CDbl(edu_mstDT(0).next_year_money) / dsp1)
             End If
             Dim increase_year As Double = 0
             Dim high1_upval, high2_upval, high3_upval, high1_val, high2_val, high3_val As Double
