@@ -15,6 +15,8 @@ Partial Public Class Form1
         ' and would not include the new value otherwise.
         Me.Eme_chi_edu_tbl1_4BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
+        Dim high_school_val As Double
+        Double.TryParse(maineme_chi_edu_high_school_val4.Text, high_school_val)
 
 
         Dim eme_chi_edu_tbl1_44DataTable As moneyDataSet.eme_chi_edu_tbl1_4DataTable = Nothing
@@ -48,7 +50,7 @@ Partial Public Class Form1
                     ' Past the first year, the entered cost is spread evenly over the years left
                     ' and rounded up. Example: 600000 with school_age 3 and grade 2 gives 600000 /
                     ' 2 = 300000 for each remaining year.
-                    age_val_all = Math.Ceiling(CDbl(maineme_chi_edu_high_school_val4.Text) / Convert.ToDouble(edu_mstDataTable(0).school_age - eme_chi_edu_tbl1_44DataTable(0).sch_status_grade + 1))
+                    age_val_all = Math.Ceiling(high_school_val / Convert.ToDouble(edu_mstDataTable(0).school_age - eme_chi_edu_tbl1_44DataTable(0).sch_status_grade + 1))
                     age_val = age_val_all
                 Else
                     Dim age_allval As Double
@@ -58,8 +60,8 @@ Partial Public Class Form1
                     ' school_age 3 give 1100, so an entry of 1100000 becomes 500000 for the first
                     ' year and 300000 for each later year.
                     age_allval = Convert.ToDouble(edu_mstDataTable(0).first_year_money + (edu_mstDataTable(0).next_year_money * (edu_mstDataTable(0).school_age - 1)))
-                    age_val_all = Math.Ceiling(CDbl(maineme_chi_edu_high_school_val4.Text) * Convert.ToDouble(edu_mstDataTable(0).first_year_money) / age_allval)
-                    age_val = Math.Ceiling(CDbl(maineme_chi_edu_high_school_val4.Text) * Convert.ToDouble(edu_mstDataTable(0).next_year_money) / age_allval)
+                    age_val_all = Math.Ceiling(high_school_val * Convert.ToDouble(edu_mstDataTable(0).first_year_money) / age_allval)
+                    age_val = Math.Ceiling(high_school_val * Convert.ToDouble(edu_mstDataTable(0).next_year_money) / age_allval)
 
                 End If
             ElseIf eme_chi_edu_tbl1_44DataTable(0).sch_status_mno = "大学" Then
@@ -70,8 +72,8 @@ Partial Public Class Form1
             Else
                 Dim age_allval As Double
                 age_allval = Convert.ToDouble(edu_mstDataTable(0).first_year_money + (edu_mstDataTable(0).next_year_money * (edu_mstDataTable(0).school_age - 1)))
-                age_val_all = Math.Ceiling(CDbl(maineme_chi_edu_high_school_val4.Text) * Convert.ToDouble(edu_mstDataTable(0).first_year_money) / age_allval)
-                age_val = Math.Ceiling(CDbl(maineme_chi_edu_high_school_val4.Text) * Convert.ToDouble(edu_mstDataTable(0).next_year_money) / age_allval)
+                age_val_all = Math.Ceiling(high_school_val * Convert.ToDouble(edu_mstDataTable(0).first_year_money) / age_allval)
+                age_val = Math.Ceiling(high_school_val * Convert.ToDouble(edu_mstDataTable(0).next_year_money) / age_allval)
 
             End If
             Dim age_plus As Double = 0
@@ -229,6 +231,8 @@ Partial Public Class Form1
 
         Me.Eme_chi_edu_tbl1_5BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
+        Dim high_school_val As Double
+        Double.TryParse(maineme_chi_edu_high_school_val5.Text, high_school_val)
 
 
         Dim eme_chi_edu_tbl1_55DataTable As moneyDataSet.eme_chi_edu_tbl1_5DataTable = Nothing
@@ -253,13 +257,13 @@ Partial Public Class Form1
 
             If eme_chi_edu_tbl1_55DataTable(0).sch_status_mno = "高校" Then
                 If eme_chi_edu_tbl1_55DataTable(0).sch_status_grade <> 1 Then
-                    age_val_all = Math.Ceiling(CDbl(maineme_chi_edu_high_school_val5.Text) / Convert.ToDouble(edu_mstDataTable(0).school_age - eme_chi_edu_tbl1_55DataTable(0).sch_status_grade + 1))
+                    age_val_all = Math.Ceiling(high_school_val / Convert.ToDouble(edu_mstDataTable(0).school_age - eme_chi_edu_tbl1_55DataTable(0).sch_status_grade + 1))
                     age_val = age_val_all
                 Else
                     Dim age_allval As Double
                     age_allval = Convert.ToDouble(edu_mstDataTable(0).first_year_money + (edu_mstDataTable(0).next_year_money * (edu_mstDataTable(0).school_age - 1)))
-                    age_val_all = Math.Ceiling(CDbl(maineme_chi_edu_high_school_val5.Text) * Convert.ToDouble(edu_mstDataTable(0).first_year_money) / age_allval)
-                    age_val = Math.Ceiling(CDbl(maineme_chi_edu_high_school_val5.Text) * Convert.ToDouble(edu_mstDataTable(0).next_year_money) / age_allval)
+                    age_val_all = Math.Ceiling(high_school_val * Convert.ToDouble(edu_mstDataTable(0).first_year_money) / age_allval)
+                    age_val = Math.Ceiling(high_school_val * Convert.ToDouble(edu_mstDataTable(0).next_year_money) / age_allval)
 
                 End If
             ElseIf eme_chi_edu_tbl1_55DataTable(0).sch_status_mno = "大学" Then
@@ -268,8 +272,8 @@ Partial Public Class Form1
             Else
                 Dim age_allval As Double
                 age_allval = Convert.ToDouble(edu_mstDataTable(0).first_year_money + (edu_mstDataTable(0).next_year_money * (edu_mstDataTable(0).school_age - 1)))
-                age_val_all = Math.Ceiling(CDbl(maineme_chi_edu_high_school_val5.Text) * Convert.ToDouble(edu_mstDataTable(0).first_year_money) / age_allval)
-                age_val = Math.Ceiling(CDbl(maineme_chi_edu_high_school_val5.Text) * Convert.ToDouble(edu_mstDataTable(0).next_year_money) / age_allval)
+                age_val_all = Math.Ceiling(high_school_val * Convert.ToDouble(edu_mstDataTable(0).first_year_money) / age_allval)
+                age_val = Math.Ceiling(high_school_val * Convert.ToDouble(edu_mstDataTable(0).next_year_money) / age_allval)
 
             End If
             Dim age_plus As Double = 0
