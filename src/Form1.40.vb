@@ -17,6 +17,8 @@ Partial Public Class Form1
         ' hold the typed value.
         Eme_chi_edu_tbl1_6BindingSource.EndEdit()
         TableAdapterManager.UpdateAll(MoneyDataSet)
+        Dim high_school_val As Double
+        Double.TryParse(maineme_chi_edu_high_school_val6.Text, high_school_val)
         Dim eme_chi_edu_tbl_0 As moneyDataSet.eme_chi_edu_tbl1_6DataTable = Eme_chi_edu_tbl1_6TableAdapter.GetData(plan_sel_family_no.Text, sel_fami_pat_no.Text)
         Dim fam_pat_tbl_0 As moneyDataSet.fam_pat_tblDataTable = Fam_pat_tblTableAdapter.GetDataBy1(plan_sel_family_no.Text, sel_fami_pat_no.Text)
         ' base_date and fam_birthday must be "/"-separated as year, month and day. All three parts
@@ -47,9 +49,8 @@ Partial Public Class Form1
                 If eme_chi_edu_tbl_0.Item(0).sch_status_grade <> 1 Then
                     ' Mid-course, the entry is spread evenly over the remaining years, the current
                     ' one included. Example: 900000 with school_age 3 and grade 2 gives 450000 per
-                    ' year. CDbl throws on empty or non-numeric text, and by then the edit has
-                    ' already been saved.
-                    first_hval = Math.Ceiling(CDbl(maineme_chi_edu_high_school_val6.Text) / Convert.ToDouble((edu_mst_0.Item(0).school_age - eme_chi_edu_tbl_0.Item(0).sch_status_grade + 1)))
+                    ' year.
+                    first_hval = Math.Ceiling(high_school_val / Convert.ToDouble((edu_mst_0.Item(0).school_age - eme_chi_edu_tbl_0.Item(0).sch_status_grade + 1)))
                     next_hval = first_hval
                 Else
                     fyear_money = Convert.ToDouble(edu_mst_0.Item(0).first_year_money + edu_mst_0.Item(0).next_year_money * (edu_mst_0.Item(0).school_age - 1))
@@ -58,8 +59,8 @@ Partial Public Class Form1
                     ' 3 give fyear_money 1300000, and an entry of 650000 becomes 250000 and
                     ' 200000. Each share is rounded up, so the yearly amounts can add up to
                     ' slightly more than the entry.
-                    first_hval = Math.Ceiling(CDbl(maineme_chi_edu_high_school_val6.Text) * Convert.ToDouble(edu_mst_0.Item(0).first_year_money) / fyear_money)
-                    next_hval = Math.Ceiling(CDbl(maineme_chi_edu_high_school_val6.Text) * Convert.ToDouble(edu_mst_0.Item(0).next_year_money) / fyear_money)
+                    first_hval = Math.Ceiling(high_school_val * Convert.ToDouble(edu_mst_0.Item(0).first_year_money) / fyear_money)
+                    next_hval = Math.Ceiling(high_school_val * Convert.ToDouble(edu_mst_0.Item(0).next_year_money) / fyear_money)
                 End If
             ElseIf eme_chi_edu_tbl_0.Item(0).sch_status_mno = "大学" Then
                 ' For "大学" every yearly amount comes out as 0, because first_hval and next_hval
@@ -68,8 +69,8 @@ Partial Public Class Form1
                 next_hval = first_hval
             Else
                 fyear_money = Convert.ToDouble(edu_mst_0.Item(0).first_year_money + edu_mst_0.Item(0).next_year_money * (edu_mst_0.Item(0).school_age - 1))
-                first_hval = Math.Ceiling(CDbl(maineme_chi_edu_high_school_val6.Text) * Convert.ToDouble(edu_mst_0.Item(0).first_year_money) / fyear_money)
-                next_hval = Math.Ceiling(CDbl(maineme_chi_edu_high_school_val6.Text) * Convert.ToDouble(edu_mst_0.Item(0).next_year_money) / fyear_money)
+                first_hval = Math.Ceiling(high_school_val * Convert.ToDouble(edu_mst_0.Item(0).first_year_money) / fyear_money)
+                next_hval = Math.Ceiling(high_school_val * Convert.ToDouble(edu_mst_0.Item(0).next_year_money) / fyear_money)
             End If
 
             ptn = 0
@@ -184,6 +185,8 @@ Partial Public Class Form1
     Private Sub maineme_chi_edu_high_school_val7_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles maineme_chi_edu_high_school_val7.Validated
         Eme_chi_edu_tbl1_7BindingSource.EndEdit()
         TableAdapterManager.UpdateAll(MoneyDataSet)
+        Dim high_school_val As Double
+        Double.TryParse(maineme_chi_edu_high_school_val7.Text, high_school_val)
         Dim eme_chi_edu_tbl_0 As moneyDataSet.eme_chi_edu_tbl1_7DataTable = Eme_chi_edu_tbl1_7TableAdapter.GetData(plan_sel_family_no.Text, sel_fami_pat_no.Text)
         Dim fam_pat_tbl_0 As moneyDataSet.fam_pat_tblDataTable = Fam_pat_tblTableAdapter.GetDataBy1(plan_sel_family_no.Text, sel_fami_pat_no.Text)
         Dim sptdt As String() = Split(fam_pat_tbl_0.Item(0).base_date, "/")
@@ -206,20 +209,20 @@ Partial Public Class Form1
 
             If eme_chi_edu_tbl_0.Item(0).sch_status_mno = "高校" Then
                 If eme_chi_edu_tbl_0.Item(0).sch_status_grade <> 1 Then
-                    first_hval = Math.Ceiling(CDbl(maineme_chi_edu_high_school_val7.Text) / Convert.ToDouble((edu_mst_0.Item(0).school_age - eme_chi_edu_tbl_0.Item(0).sch_status_grade + 1)))
+                    first_hval = Math.Ceiling(high_school_val / Convert.ToDouble((edu_mst_0.Item(0).school_age - eme_chi_edu_tbl_0.Item(0).sch_status_grade + 1)))
                     next_hval = first_hval
                 Else
                     fyear_money = Convert.ToDouble(edu_mst_0.Item(0).first_year_money + edu_mst_0.Item(0).next_year_money * (edu_mst_0.Item(0).school_age - 1))
-                    first_hval = Math.Ceiling(CDbl(maineme_chi_edu_high_school_val7.Text) * Convert.ToDouble(edu_mst_0.Item(0).first_year_money) / fyear_money)
-                    next_hval = Math.Ceiling(CDbl(maineme_chi_edu_high_school_val7.Text) * Convert.ToDouble(edu_mst_0.Item(0).next_year_money) / fyear_money)
+                    first_hval = Math.Ceiling(high_school_val * Convert.ToDouble(edu_mst_0.Item(0).first_year_money) / fyear_money)
+                    next_hval = Math.Ceiling(high_school_val * Convert.ToDouble(edu_mst_0.Item(0).next_year_money) / fyear_money)
                 End If
             ElseIf eme_chi_edu_tbl_0.Item(0).sch_status_mno = "大学" Then
                 first_hval = 0
                 next_hval = first_hval
             Else
                 fyear_money = Convert.ToDouble(edu_mst_0.Item(0).first_year_money + edu_mst_0.Item(0).next_year_money * (edu_mst_0.Item(0).school_age - 1))
-                first_hval = Math.Ceiling(CDbl(maineme_chi_edu_high_school_val7.Text) * Convert.ToDouble(edu_mst_0.Item(0).first_year_money) / fyear_money)
-                next_hval = Math.Ceiling(CDbl(maineme_chi_edu_high_school_val7.Text) * Convert.ToDouble(edu_mst_0.Item(0).next_year_money) / fyear_money)
+                first_hval = Math.Ceiling(high_school_val * Convert.ToDouble(edu_mst_0.Item(0).first_year_money) / fyear_money)
+                next_hval = Math.Ceiling(high_school_val * Convert.ToDouble(edu_mst_0.Item(0).next_year_money) / fyear_money)
             End If
 
             ptn = 0
