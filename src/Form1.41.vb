@@ -48,6 +48,8 @@ Partial Public Class Form1
         Dim totsanyear As Double
         Dim all_valeme_chi_edu_tbl1_8 As Double
         Dim all_upvaleme_chi_edu_tbl1_8 As Double
+        Dim high_school_val As Double
+        Double.TryParse(maineme_chi_edu_high_school_val8.Text, high_school_val)
         ' Without a master row for this high school, nothing is split, saved or refreshed beyond
         ' the UpdateAll above.
         If edu_mstDt3.Rows.Count > 0 Then
@@ -55,7 +57,7 @@ Partial Public Class Form1
                 If eme_chi_edu_tbl1_8_dt1(0).sch_status_grade <> 1 Then
                     ' Past grade 1, the amount is split evenly over the remaining years and
                     ' rounded up, e.g. 600000 at grade 2 of a 3-year school gives 300000 per year.
-                    all_valdividesyearcam = Math.Ceiling(maineme_chi_edu_high_school_val8.Text / (edu_mstDt3(0).school_age - eme_chi_edu_tbl1_8_dt1(0).sch_status_grade + 1))
+                    all_valdividesyearcam = Math.Ceiling(high_school_val / (edu_mstDt3(0).school_age - eme_chi_edu_tbl1_8_dt1(0).sch_status_grade + 1))
                     all_valdividesyearnext = all_valdividesyearcam
                 Else
                     ' The amount is split in proportion to the master first-year and later-year
@@ -63,8 +65,8 @@ Partial Public Class Form1
                     ' so 1100000 gives 500000 and then 300000. Rounding up can make the parts sum
                     ' to more than the entry.
                     totyearup = edu_mstDt3(0).first_year_money + (edu_mstDt3(0).next_year_money * (edu_mstDt3(0).school_age - 1))
-                    all_valdividesyearcam = Math.Ceiling(maineme_chi_edu_high_school_val8.Text * edu_mstDt3(0).first_year_money / totyearup)
-                    all_valdividesyearnext = Math.Ceiling(maineme_chi_edu_high_school_val8.Text * edu_mstDt3(0).next_year_money / totyearup)
+                    all_valdividesyearcam = Math.Ceiling(high_school_val * edu_mstDt3(0).first_year_money / totyearup)
+                    all_valdividesyearnext = Math.Ceiling(high_school_val * edu_mstDt3(0).next_year_money / totyearup)
                 End If
             ElseIf eme_chi_edu_tbl1_8_dt1(0).sch_status_mno = "大学" Then
                 ' The child is already at university, so no high-school cost remains.
@@ -72,8 +74,8 @@ Partial Public Class Form1
                 all_valdividesyearnext = all_valdividesyearcam
             Else
                 totyearup = edu_mstDt3(0).first_year_money + (edu_mstDt3(0).next_year_money * (edu_mstDt3(0).school_age - 1))
-                all_valdividesyearcam = Math.Ceiling(maineme_chi_edu_high_school_val8.Text * edu_mstDt3(0).first_year_money / totyearup)
-                all_valdividesyearnext = Math.Ceiling(maineme_chi_edu_high_school_val8.Text * edu_mstDt3(0).next_year_money / totyearup)
+                all_valdividesyearcam = Math.Ceiling(high_school_val * edu_mstDt3(0).first_year_money / totyearup)
+                all_valdividesyearnext = Math.Ceiling(high_school_val * edu_mstDt3(0).next_year_money / totyearup)
             End If
             staytotyear = 0
             ' Only the remaining grades get values, and the current year is not inflated. Grade 3
