@@ -25,6 +25,8 @@ Partial Public Class Form1
         ' below see the amount just typed.
         Me.Eme_chi_edu_tbl1_2BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
+        Dim college_val As Double
+        Double.TryParse(maineme_chi_edu_college_school_val2.Text, college_val)
 
         'EME_CHI_EDU_TBL1_2データ読込み
         Dim ds_eme_chi_edu_tbl1_2 As moneyDataSet.eme_chi_edu_tbl1_2DataTable
@@ -107,7 +109,7 @@ Partial Public Class Form1
                             ' current grade included. For example, school_age 4, grade 2 and
                             ' 1,000,000 give 3 years and Ceiling(333,333.33) = 333,334 each. If
                             ' the grade is above school_age, both values stay 0.
-                            tmp_first_year_val = Math.Ceiling(maineme_chi_edu_college_school_val2.Text / (ds_edu_mst.Item(0).school_age - ds_eme_chi_edu_tbl1_2.Item(0).sch_status_grade + 1))
+                            tmp_first_year_val = Math.Ceiling(college_val / (ds_edu_mst.Item(0).school_age - ds_eme_chi_edu_tbl1_2.Item(0).sch_status_grade + 1))
                             tmp_next_year_val = tmp_first_year_val
                         End If
                     Else
@@ -122,9 +124,9 @@ Partial Public Class Form1
                                             + (ds_edu_mst.Item(0).next_year_money + ds_edu_mst.Item(0).send_money) _
                                             * (ds_edu_mst.Item(0).school_age - 1)
                             '小数点第１以下は切り上げ
-                            tmp_first_year_val = Math.Ceiling(maineme_chi_edu_college_school_val2.Text * (ds_edu_mst.Item(0).first_year_money + ds_edu_mst.Item(0).send_money) / tmp_val_all)
+                            tmp_first_year_val = Math.Ceiling(college_val * (ds_edu_mst.Item(0).first_year_money + ds_edu_mst.Item(0).send_money) / tmp_val_all)
                             '小数点第１以下は切り上げ
-                            tmp_next_year_val = Math.Ceiling(maineme_chi_edu_college_school_val2.Text _
+                            tmp_next_year_val = Math.Ceiling(college_val _
                                                 * (ds_edu_mst.Item(0).next_year_money + ds_edu_mst.Item(0).send_money) _
                                                 / tmp_val_all)
                         Else
@@ -132,10 +134,10 @@ Partial Public Class Form1
                             ' school_age 4 give a total of 2,300.
                             tmp_val_all = ds_edu_mst.Item(0).first_year_money + ds_edu_mst.Item(0).next_year_money * (ds_edu_mst.Item(0).school_age - 1)
                             '小数点第１以下は切り上げ
-                            tmp_first_year_val = Math.Ceiling(maineme_chi_edu_college_school_val2.Text _
+                            tmp_first_year_val = Math.Ceiling(college_val _
                                                 * ds_edu_mst.Item(0).first_year_money / tmp_val_all)
 
-                            tmp_next_year_val = Math.Ceiling(maineme_chi_edu_college_school_val2.Text _
+                            tmp_next_year_val = Math.Ceiling(college_val _
                                                 * (ds_edu_mst.Item(0).next_year_money) _
                                                 / tmp_val_all)
                         End If
@@ -147,12 +149,12 @@ Partial Public Class Form1
                                             + ds_edu_mst.Item(0).send_money _
                                             + (ds_edu_mst.Item(0).next_year_money + ds_edu_mst.Item(0).send_money) _
                                             * (ds_edu_mst.Item(0).school_age - 1)
-                        tmp_first_year_val = Math.Ceiling(maineme_chi_edu_college_school_val2.Text * (ds_edu_mst.Item(0).first_year_money + ds_edu_mst.Item(0).send_money) / tmp_val_all)
-                        tmp_next_year_val = Math.Ceiling(maineme_chi_edu_college_school_val2.Text * (ds_edu_mst.Item(0).next_year_money + ds_edu_mst.Item(0).send_money) / tmp_val_all)
+                        tmp_first_year_val = Math.Ceiling(college_val * (ds_edu_mst.Item(0).first_year_money + ds_edu_mst.Item(0).send_money) / tmp_val_all)
+                        tmp_next_year_val = Math.Ceiling(college_val * (ds_edu_mst.Item(0).next_year_money + ds_edu_mst.Item(0).send_money) / tmp_val_all)
                     Else
                         tmp_val_all = ds_edu_mst.Item(0).first_year_money + ds_edu_mst.Item(0).next_year_money * (ds_edu_mst.Item(0).school_age - 1)
-                        tmp_first_year_val = Math.Ceiling(maineme_chi_edu_college_school_val2.Text * ds_edu_mst.Item(0).first_year_money / tmp_val_all)
-                        tmp_next_year_val = Math.Ceiling(maineme_chi_edu_college_school_val2.Text * ds_edu_mst.Item(0).next_year_money / tmp_val_all)
+                        tmp_first_year_val = Math.Ceiling(college_val * ds_edu_mst.Item(0).first_year_money / tmp_val_all)
+                        tmp_next_year_val = Math.Ceiling(college_val * ds_edu_mst.Item(0).next_year_money / tmp_val_all)
                     End If
                 End If
             End If
