@@ -270,7 +270,7 @@ Partial Public Class Form1
             ' Runs after the grade branches and, under the same school_age conditions, overwrites
             ' every slot they could set. So for a child not yet at university, including an empty
             ' status, the grade has no effect on the stored amounts.
-            If eme_chi_edu_tbl1_4DataTable(0).sch_status_mno = "" Or eme_chi_edu_tbl1_4DataTable(0).sch_status_mno = "小学校" Or eme_chi_edu_tbl1_4DataTable(0).sch_status_mno = "中学校" Or eme_chi_edu_tbl1_4DataTable(0).sch_status_mno = "高校" Then
+            If eme_chi_edu_tbl1_4DataTable(0).sch_status_mno = "" Or eme_chi_edu_tbl1_4DataTable(0).sch_status_mno = "幼稚園" Or eme_chi_edu_tbl1_4DataTable(0).sch_status_mno = "小学校" Or eme_chi_edu_tbl1_4DataTable(0).sch_status_mno = "中学校" Or eme_chi_edu_tbl1_4DataTable(0).sch_status_mno = "高校" Then
 
                 Dim diff_num_sosltbirthmonth As Double
 
