@@ -10,6 +10,8 @@ Partial Public Class Form1
         ' amount part of what the following GetData calls read back.
         Me.Eme_chi_edu_tbl1_5BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
+        Dim college_val As Double
+        Double.TryParse(maineme_chi_edu_college_school_val5.Text, college_val)
 
         ' Every lookup below reads row (0). An empty result for the selected family and pattern
         ' throws instead of skipping the calculation.
@@ -62,7 +64,7 @@ Partial Public Class Form1
                             ' the remaining years. Example: school_age 4, grade 3, amount
                             ' 1,000,000 gives 500,000 a year. If grade exceeds school_age, sch_p1
                             ' and sch_p2 stay 0.
-                            sch_p1 = Math.Ceiling(maineme_chi_edu_college_school_val5.Text / Convert.ToDouble((edu_mstDataTable1(0).school_age - dteschoolyearDataTable5(0).sch_status_grade) + 1))
+                            sch_p1 = Math.Ceiling(college_val / Convert.ToDouble((edu_mstDataTable1(0).school_age - dteschoolyearDataTable5(0).sch_status_grade) + 1))
                             sch_p2 = sch_p1
                         End If
                     Else
@@ -71,8 +73,8 @@ Partial Public Class Form1
                             ' weight of the whole course, and each year gets its share of the
                             ' entered amount.
                             sch_sum1 = Convert.ToDouble((edu_mstDataTable1(0).first_year_money + edu_mstDataTable1(0).send_money) + (edu_mstDataTable1(0).next_year_money + edu_mstDataTable1(0).send_money) * (edu_mstDataTable1(0).school_age - 1))
-                            sch_p1 = Math.Ceiling(maineme_chi_edu_college_school_val5.Text * (Convert.ToDouble(edu_mstDataTable1(0).first_year_money + edu_mstDataTable1(0).send_money)) / sch_sum1)
-                            sch_p2 = Math.Ceiling(maineme_chi_edu_college_school_val5.Text * (Convert.ToDouble(edu_mstDataTable1(0).next_year_money + edu_mstDataTable1(0).send_money)) / sch_sum1)
+                            sch_p1 = Math.Ceiling(college_val * (Convert.ToDouble(edu_mstDataTable1(0).first_year_money + edu_mstDataTable1(0).send_money)) / sch_sum1)
+                            sch_p2 = Math.Ceiling(college_val * (Convert.ToDouble(edu_mstDataTable1(0).next_year_money + edu_mstDataTable1(0).send_money)) / sch_sum1)
                         Else
                             ' Example: school_age 4, first_year_money 100, next_year_money 80.
                             ' sch_sum1 = 100 + 80*3 = 340. An amount of 3,400,000 gives sch_p1 =
@@ -80,8 +82,8 @@ Partial Public Class Form1
                             sch_sum1 = Convert.ToDouble(edu_mstDataTable1(0).first_year_money + edu_mstDataTable1(0).next_year_money * (edu_mstDataTable1(0).school_age - 1))
                             ' Math.Ceiling rounds each year up. The per-year amounts can therefore
                             ' add up to slightly more than the entered total.
-                            sch_p1 = Math.Ceiling(maineme_chi_edu_college_school_val5.Text * Convert.ToDouble(edu_mstDataTable1(0).first_year_money) / sch_sum1)
-                            sch_p2 = Math.Ceiling(maineme_chi_edu_college_school_val5.Text * Convert.ToDouble(edu_mstDataTable1(0).next_year_money) / sch_sum1)
+                            sch_p1 = Math.Ceiling(college_val * Convert.ToDouble(edu_mstDataTable1(0).first_year_money) / sch_sum1)
+                            sch_p2 = Math.Ceiling(college_val * Convert.ToDouble(edu_mstDataTable1(0).next_year_money) / sch_sum1)
                         End If
                     End If
 
@@ -90,12 +92,12 @@ Partial Public Class Form1
                     ' weighted from year 1.
                     If dteschoolyearDataTable5(0).area_mno = "仕送り" Then
                         sch_sum1 = Convert.ToDouble((edu_mstDataTable1(0).first_year_money + edu_mstDataTable1(0).send_money) + (edu_mstDataTable1(0).next_year_money + edu_mstDataTable1(0).send_money) * (edu_mstDataTable1(0).school_age - 1))
-                        sch_p1 = Math.Ceiling(maineme_chi_edu_college_school_val5.Text * (Convert.ToDouble(edu_mstDataTable1(0).first_year_money + edu_mstDataTable1(0).send_money)) / sch_sum1)
-                        sch_p2 = Math.Ceiling(maineme_chi_edu_college_school_val5.Text * (Convert.ToDouble(edu_mstDataTable1(0).next_year_money + edu_mstDataTable1(0).send_money)) / sch_sum1)
+                        sch_p1 = Math.Ceiling(college_val * (Convert.ToDouble(edu_mstDataTable1(0).first_year_money + edu_mstDataTable1(0).send_money)) / sch_sum1)
+                        sch_p2 = Math.Ceiling(college_val * (Convert.ToDouble(edu_mstDataTable1(0).next_year_money + edu_mstDataTable1(0).send_money)) / sch_sum1)
                     Else
                         sch_sum1 = Convert.ToDouble(edu_mstDataTable1(0).first_year_money + edu_mstDataTable1(0).next_year_money * (edu_mstDataTable1(0).school_age - 1))
-                        sch_p1 = Math.Ceiling(maineme_chi_edu_college_school_val5.Text * Convert.ToDouble(edu_mstDataTable1(0).first_year_money) / sch_sum1)
-                        sch_p2 = Math.Ceiling(maineme_chi_edu_college_school_val5.Text * Convert.ToDouble(edu_mstDataTable1(0).next_year_money) / sch_sum1)
+                        sch_p1 = Math.Ceiling(college_val * Convert.ToDouble(edu_mstDataTable1(0).first_year_money) / sch_sum1)
+                        sch_p2 = Math.Ceiling(college_val * Convert.ToDouble(edu_mstDataTable1(0).next_year_money) / sch_sum1)
                     End If
 
                 End If
