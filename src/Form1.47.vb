@@ -36,6 +36,8 @@ Partial Public Class Form1
         Eme_chi_edu_tbl1_7BindingSource.EndEdit()
 
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
+        Dim college_val As Double
+        Double.TryParse(maineme_chi_edu_college_school_val7.Text, college_val)
         ' Only the first row of each lookup is used; an empty result throws here or at the next
         ' index.
         Dim Eme As moneyDataSet.eme_chi_edu_tbl1_7DataTable = Eme_chi_edu_tbl1_7TableAdapter.GetData(CInt(plan_sel_family_no.Text), CInt(sel_fami_pat_no.Text))
@@ -76,7 +78,7 @@ Partial Public Class Form1
                     ' 1,000,000 a year. A grade above school_age leaves a and b at 0.
                     If Eme(0).sch_status_grade <> 1 Then
                         If edu(0).school_age >= Eme(0).sch_status_grade Then
-                            a = Math.Ceiling(CDbl(maineme_chi_edu_college_school_val7.Text) / (edu(0).school_age - Eme(0).sch_status_grade + 1))
+                            a = Math.Ceiling(college_val / (edu(0).school_age - Eme(0).sch_status_grade + 1))
                             b = a
                         End If
                     Else
@@ -85,26 +87,26 @@ Partial Public Class Form1
                             ' each later year, with send_money added to both. Rounding up can make
                             ' a + b*(years-1) exceed the entered cost by a few units.
                             as_t = edu(0).first_year_money + edu(0).send_money + (edu(0).next_year_money + edu(0).send_money) * (edu(0).school_age - 1)
-                            a = Math.Ceiling(CDbl(maineme_chi_edu_college_school_val7.Text) * (edu(0).first_year_money + edu(0).send_money) / as_t)
-                            b = Math.Ceiling(CDbl(maineme_chi_edu_college_school_val7.Text) * (edu(0).next_year_money + edu(0).send_money) / as_t)
+                            a = Math.Ceiling(college_val * (edu(0).first_year_money + edu(0).send_money) / as_t)
+                            b = Math.Ceiling(college_val * (edu(0).next_year_money + edu(0).send_money) / as_t)
                         Else
                             ' Example: first 1,200,000, next 900,000, 4 years gives as_t
                             ' 3,900,000. A cost of 7,800,000 then gives a = 2,400,000 and b =
                             ' 1,800,000.
                             as_t = edu(0).first_year_money + edu(0).next_year_money * (edu(0).school_age - 1)
-                            a = Math.Ceiling(CDbl(maineme_chi_edu_college_school_val7.Text) * edu(0).first_year_money / as_t)
-                            b = Math.Ceiling(CDbl(maineme_chi_edu_college_school_val7.Text) * edu(0).next_year_money / as_t)
+                            a = Math.Ceiling(college_val * edu(0).first_year_money / as_t)
+                            b = Math.Ceiling(college_val * edu(0).next_year_money / as_t)
                         End If
                     End If
                 Else
                     If Eme(0).area_mno = "仕送り" Then
                         as_t = edu(0).first_year_money + edu(0).send_money + (edu(0).next_year_money + edu(0).send_money) * (edu(0).school_age - 1)
-                        a = Math.Ceiling(CDbl(maineme_chi_edu_college_school_val7.Text) * (edu(0).first_year_money + edu(0).send_money) / as_t)
-                        b = Math.Ceiling(CDbl(maineme_chi_edu_college_school_val7.Text) * (edu(0).next_year_money + edu(0).send_money) / as_t)
+                        a = Math.Ceiling(college_val * (edu(0).first_year_money + edu(0).send_money) / as_t)
+                        b = Math.Ceiling(college_val * (edu(0).next_year_money + edu(0).send_money) / as_t)
                     Else
                         as_t = edu(0).first_year_money + edu(0).next_year_money * (edu(0).school_age - 1)
-                        a = Math.Ceiling(CDbl(maineme_chi_edu_college_school_val7.Text) * edu(0).first_year_money / as_t)
-                        b = Math.Ceiling(CDbl(maineme_chi_edu_college_school_val7.Text) * edu(0).next_year_money / as_t)
+                        a = Math.Ceiling(college_val * edu(0).first_year_money / as_t)
+                        b = Math.Ceiling(college_val * edu(0).next_year_money / as_t)
                     End If
                 End If
             End If
