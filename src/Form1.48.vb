@@ -34,6 +34,8 @@ Partial Class Form1
         Dim ageTopMonth As Double
         Dim school_val_base As String
         Dim school_dt As MoneyDataSet.edu_mstDataTable
+        Dim college_val As Double
+        Double.TryParse(maineme_chi_edu_college_school_val8.Text, college_val)
         ' The master key is 大学 plus the school type. Only 私立 with a non-empty study_mno adds the
         ' field.
         If chi_edu_dt(0).collenge_mno = "国立" Then
@@ -61,7 +63,7 @@ Partial Class Form1
 
 
                         If Not school_dt(0).school_age < chi_edu_dt(0).sch_status_grade Then
-                            base_val = Math.Ceiling(maineme_chi_edu_college_school_val8.Text / (school_dt(0).school_age - chi_edu_dt(0).sch_status_grade + 1))
+                            base_val = Math.Ceiling(college_val / (school_dt(0).school_age - chi_edu_dt(0).sch_status_grade + 1))
                             up_val = base_val
                         End If
                     Else
@@ -74,12 +76,12 @@ Partial Class Form1
                             ' With 仕送り, send_money is added to every year before the shares are
                             ' taken.
                             all_val = school_dt(0).first_year_money + school_dt(0).send_money + (school_dt(0).next_year_money + school_dt(0).send_money) * (school_dt(0).school_age - 1)
-                            base_val = Math.Ceiling(maineme_chi_edu_college_school_val8.Text * (school_dt(0).first_year_money + school_dt(0).send_money) / all_val)
-                            up_val = Math.Ceiling(maineme_chi_edu_college_school_val8.Text * (school_dt(0).next_year_money + school_dt(0).send_money) / all_val)
+                            base_val = Math.Ceiling(college_val * (school_dt(0).first_year_money + school_dt(0).send_money) / all_val)
+                            up_val = Math.Ceiling(college_val * (school_dt(0).next_year_money + school_dt(0).send_money) / all_val)
                         Else
                             all_val = school_dt(0).first_year_money + school_dt(0).next_year_money * (school_dt(0).school_age - 1)
-                            base_val = Math.Ceiling(maineme_chi_edu_college_school_val8.Text * school_dt(0).first_year_money / all_val)
-                            up_val = Math.Ceiling(maineme_chi_edu_college_school_val8.Text * school_dt(0).next_year_money / all_val)
+                            base_val = Math.Ceiling(college_val * school_dt(0).first_year_money / all_val)
+                            up_val = Math.Ceiling(college_val * school_dt(0).next_year_money / all_val)
                         End If
 
 
@@ -88,12 +90,12 @@ Partial Class Form1
                 Else
                     If chi_edu_dt(0).area_mno = "仕送り" Then
                         all_val = school_dt(0).first_year_money + school_dt(0).send_money + (school_dt(0).next_year_money + school_dt(0).send_money) * (school_dt(0).school_age - 1)
-                        base_val = Math.Ceiling(maineme_chi_edu_college_school_val8.Text * (school_dt(0).first_year_money + school_dt(0).send_money) / all_val)
-                        up_val = Math.Ceiling(maineme_chi_edu_college_school_val8.Text * (school_dt(0).next_year_money + school_dt(0).send_money) / all_val)
+                        base_val = Math.Ceiling(college_val * (school_dt(0).first_year_money + school_dt(0).send_money) / all_val)
+                        up_val = Math.Ceiling(college_val * (school_dt(0).next_year_money + school_dt(0).send_money) / all_val)
                     Else
                         all_val = school_dt(0).first_year_money + school_dt(0).next_year_money * (school_dt(0).school_age - 1)
-                        base_val = Math.Ceiling(maineme_chi_edu_college_school_val8.Text * school_dt(0).first_year_money / all_val)
-                        up_val = Math.Ceiling(maineme_chi_edu_college_school_val8.Text * school_dt(0).next_year_money / all_val)
+                        base_val = Math.Ceiling(college_val * school_dt(0).first_year_money / all_val)
+                        up_val = Math.Ceiling(college_val * school_dt(0).next_year_money / all_val)
                     End If
                 End If
             End If
