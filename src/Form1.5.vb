@@ -218,7 +218,7 @@ Partial Public Class Form1
                 uP_ele6_money = Math.Pow(1 + (increse_per / 100), cash_ym) * uP_ele_money
             End If
 
-            If chieducash5.Item(0).sch_status_mno = "" Then
+            If Not (chieducash5.Item(0).sch_status_mno = "小学校" Or chieducash5.Item(0).sch_status_mno = "大学" Or chieducash5.Item(0).sch_status_mno = "高校" Or chieducash5.Item(0).sch_status_mno = "中学校") Then
                 If Not child_strus.Item(0).Isfam_birthdayNull Then
                     Dim base_births() As String
                     Dim base_birth As String = child_strus.Item(0).fam_birthday
