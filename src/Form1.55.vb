@@ -54,6 +54,8 @@ Partial Public Class Form1
         Dim grade1_val As Double
         Dim next_year_val1 As Double
         Dim syougaku_ss As Double
+        Dim ele_input_val As Double = 0
+        If IsNumeric(subeme_chi_edu_ele_school_val3.Text) Then ele_input_val = CType(subeme_chi_edu_ele_school_val3.Text, Double)
 
         If syougaku_edu_rs.Rows.Count > 0 Then
             If child_data(0).sch_status_mno = "小学校" Then
@@ -61,7 +63,7 @@ Partial Public Class Form1
                     ' Starting partway through school, the entered amount is spread evenly over
                     ' the years left, rounded up. For example, 300000 with 6 school years at grade
                     ' 4 gives 300000 / 3 = 100000 a year.
-                    grade1_val = Ceiling(CType(subeme_chi_edu_ele_school_val3.Text, Double) / (syougaku_edu_rs(0).school_age - child_data(0).sch_status_grade + 1))
+                    grade1_val = Ceiling(ele_input_val / (syougaku_edu_rs(0).school_age - child_data(0).sch_status_grade + 1))
                     next_year_val1 = grade1_val
                 Else
                     ' This is the master's full-course cost, the first year plus the later years.
@@ -70,8 +72,8 @@ Partial Public Class Form1
                     ' The entered amount is split in the master's first-year-to-later-year ratio,
                     ' rounded up. With the master above, 1300000 gives 300000 for the first year
                     ' and 200000 for each later year.
-                    grade1_val = Ceiling(CType(subeme_chi_edu_ele_school_val3.Text, Double) * syougaku_edu_rs(0).first_year_money / syougaku_ss)
-                    next_year_val1 = Ceiling(CType(subeme_chi_edu_ele_school_val3.Text, Double) * syougaku_edu_rs(0).next_year_money / syougaku_ss)
+                    grade1_val = Ceiling(ele_input_val * syougaku_edu_rs(0).first_year_money / syougaku_ss)
+                    next_year_val1 = Ceiling(ele_input_val * syougaku_edu_rs(0).next_year_money / syougaku_ss)
                 End If
             ElseIf child_data(0).sch_status_mno = "大学" Or child_data(0).sch_status_mno = "高校" Or child_data(0).sch_status_mno = "中学校" Then
                 ' A child already past elementary school has no elementary cost left.
@@ -81,8 +83,8 @@ Partial Public Class Form1
                 ' Any other status, including no status, uses the same ratio split as a child in
                 ' grade 1.
                 syougaku_ss = CType(syougaku_edu_rs(0).first_year_money + syougaku_edu_rs(0).next_year_money * (syougaku_edu_rs(0).school_age - 1), Double)
-                grade1_val = Ceiling(CType(subeme_chi_edu_ele_school_val3.Text, Double) * syougaku_edu_rs(0).first_year_money / syougaku_ss)
-                next_year_val1 = Ceiling(CType(subeme_chi_edu_ele_school_val3.Text, Double) * syougaku_edu_rs(0).next_year_money / syougaku_ss)
+                grade1_val = Ceiling(ele_input_val * syougaku_edu_rs(0).first_year_money / syougaku_ss)
+                next_year_val1 = Ceiling(ele_input_val * syougaku_edu_rs(0).next_year_money / syougaku_ss)
             End If
 
             Dim uprate As Double = 0
@@ -105,7 +107,7 @@ Partial Public Class Form1
 
             ' Only one grade block matches. Years already past stay 0, and the years ahead take
             ' exponents 0, 1, 2 and so on, so the current year has no increase.
-            If child_data(0).sch_status_grade = 6 Then
+            If child_data(0).sch_status_mno = "小学校" And child_data(0).sch_status_grade = 6 Then
                 sankoyou_grade1_val = 0
                 sankoyou_grade2_val = 0
                 sankoyou_next_year_val1 = 0
@@ -122,7 +124,7 @@ Partial Public Class Form1
                 sankoyou_next_year_val6 = (1 + up_val / 100) ^ uprate * next_year_val1
             End If
 
-            If child_data(0).sch_status_grade = 5 Then
+            If child_data(0).sch_status_mno = "小学校" And child_data(0).sch_status_grade = 5 Then
 
                 sankoyou_grade1_val = 0
                 sankoyou_grade2_val = 0
@@ -143,7 +145,7 @@ Partial Public Class Form1
                 sankoyou_next_year_val6 = (1 + up_val / 100) ^ uprate * next_year_val1
             End If
 
-            If child_data(0).sch_status_grade = 4 Then
+            If child_data(0).sch_status_mno = "小学校" And child_data(0).sch_status_grade = 4 Then
 
                 sankoyou_grade1_val = 0
                 sankoyou_grade2_val = 0
@@ -166,7 +168,7 @@ Partial Public Class Form1
                 sankoyou_next_year_val5 = next_year_val1
                 sankoyou_next_year_val6 = (1 + up_val / 100) ^ uprate * next_year_val1
             End If
-            If child_data(0).sch_status_grade = 3 Then
+            If child_data(0).sch_status_mno = "小学校" And child_data(0).sch_status_grade = 3 Then
                 sankoyou_grade1_val = 0
                 sankoyou_grade2_val = 0
                 sankoyou_next_year_val1 = 0
@@ -191,7 +193,7 @@ Partial Public Class Form1
                 sankoyou_next_year_val5 = next_year_val1
                 sankoyou_next_year_val6 = (1 + up_val / 100) ^ uprate * next_year_val1
             End If
-            If child_data(0).sch_status_grade = 2 Then
+            If child_data(0).sch_status_mno = "小学校" And child_data(0).sch_status_grade = 2 Then
 
                 sankoyou_grade1_val = 0
                 sankoyou_grade2_val = 0
@@ -220,7 +222,7 @@ Partial Public Class Form1
                 sankoyou_next_year_val5 = next_year_val1
                 sankoyou_next_year_val6 = (1 + up_val / 100) ^ uprate * next_year_val1
             End If
-            If child_data(0).sch_status_grade = 1 Then
+            If child_data(0).sch_status_mno = "小学校" And child_data(0).sch_status_grade = 1 Then
                 uprate = uprate
                 sankoyou_grade1_val = grade1_val
                 sankoyou_grade2_val = (1 + up_val / 100) ^ uprate * grade1_val
@@ -251,8 +253,8 @@ Partial Public Class Form1
                 sankoyou_next_year_val6 = (1 + up_val / 100) ^ uprate * next_year_val1
             End If
 
-            '上段にデータがない場合
-            If child_data(0).sch_status_mno = "" Then
+            '上段が小学校入学前の場合
+            If child_data(0).sch_status_mno <> "小学校" And child_data(0).sch_status_mno <> "大学" And child_data(0).sch_status_mno <> "高校" And child_data(0).sch_status_mno <> "中学校" Then
                 ' This is the child's age counted in school years at the base date. It stays 0
                 ' when there is no birthday.
                 Dim ko_sabun As Double
