@@ -208,9 +208,10 @@ Partial Public Class Form1
                 ele6_upval = (1 + up_per / 100) ^ i * ele_sch_val1
             End If
 
-            ' The child is not in school yet. The exponent starts at the number of years until
+            ' The child is not in elementary school yet. The exponent starts at the number of years until
             ' grade 1, and all six values are overwritten.
-            If eme_chi_edu_tbl2_5_tbl5_sel_row.Item(0).sch_status_mno = "" Then
+            If eme_chi_edu_tbl2_5_tbl5_sel_row.Item(0).sch_status_mno <> "小学校" And eme_chi_edu_tbl2_5_tbl5_sel_row.Item(0).sch_status_mno <> "大学" _
+                And eme_chi_edu_tbl2_5_tbl5_sel_row.Item(0).sch_status_mno <> "高校" And eme_chi_edu_tbl2_5_tbl5_sel_row.Item(0).sch_status_mno <> "中学校" Then
                 '現在子供の年齢式
                 Dim sent_child_age As Double
 
