@@ -32,6 +32,8 @@ Partial Public Class Form1
         Dim up_per As Decimal = ch_up_per_tbl(0).education_up_per
         Dim fam_stru_tbl As moneyDataSet.fam_stru_tblDataTable = Fam_stru_tblTableAdapter.GetDataBy1(plan_sel_family_no.Text, sel_fami_pat_no.Text, eme_chi_edu_tbl1(0).child_edu_fs_no)
         Dim fir_val As Double
+        Dim ele_sch_total As Double
+        Double.TryParse(subeme_chi_edu_ele_school_val7.Text, ele_sch_total)
         Dim nex_up_val, all_cost, ch_idd, all_cost1 As Double
         Dim ele1_val, ele2_val, ele3_val, ele4_val, ele5_val, ele6_val As Double
         Dim ele1_upval, ele2_upval, ele3_upval, ele4_upval, ele5_upval, ele6_upval As Double
@@ -46,7 +48,7 @@ Partial Public Class Form1
                     ' Mid-course, the typed total is split evenly over the remaining years,
                     ' rounded up. For example, with school_age 6, grade 3 and a total of 100000,
                     ' the divisor is 4 and each year gets 25000.
-                    fir_val = Ceiling(CDbl(subeme_chi_edu_ele_school_val7.Text) / (edu_tbl2(0).school_age - eme_chi_edu_tbl1(0).sch_status_grade + 1))
+                    fir_val = Ceiling(ele_sch_total / (edu_tbl2(0).school_age - eme_chi_edu_tbl1(0).sch_status_grade + 1))
                     nex_up_val = fir_val
                 Else
                     ' Otherwise each year's share is weighted by the master's yearly amounts. For
@@ -54,8 +56,8 @@ Partial Public Class Form1
                     ' 650000, and a total of 1300000 gives 300000 for the first year and 200000
                     ' for each later year.
                     all_cost = edu_tbl2(0).first_year_money + edu_tbl2(0).next_year_money * (edu_tbl2(0).school_age - 1)
-                    fir_val = Ceiling(CDbl(subeme_chi_edu_ele_school_val7.Text) * CDbl(edu_tbl2(0).first_year_money) / all_cost)
-                    nex_up_val = Ceiling(CDbl(subeme_chi_edu_ele_school_val7.Text) * CDbl(edu_tbl2(0).next_year_money) / all_cost)
+                    fir_val = Ceiling(ele_sch_total * CDbl(edu_tbl2(0).first_year_money) / all_cost)
+                    nex_up_val = Ceiling(ele_sch_total * CDbl(edu_tbl2(0).next_year_money) / all_cost)
                 End If
             ElseIf eme_chi_edu_tbl1(0).sch_status_mno = "大学" Or eme_chi_edu_tbl1(0).sch_status_mno = "高校" Or eme_chi_edu_tbl1(0).sch_status_mno = "中学校" Then
                 ' Once the status is a later school, every elementary year stays at 0.
@@ -64,8 +66,8 @@ Partial Public Class Form1
             Else
                 ' Any other status, including "", uses the same weighted split as grade 1.
                 all_cost = edu_tbl2(0).first_year_money + edu_tbl2(0).next_year_money * (edu_tbl2(0).school_age - 1)
-                fir_val = Ceiling(CDbl(subeme_chi_edu_ele_school_val7.Text) * CDbl(edu_tbl2(0).first_year_money) / all_cost)
-                nex_up_val = Ceiling(CDbl(subeme_chi_edu_ele_school_val7.Text) * CDbl(edu_tbl2(0).next_year_money) / all_cost)
+                fir_val = Ceiling(ele_sch_total * CDbl(edu_tbl2(0).first_year_money) / all_cost)
+                nex_up_val = Ceiling(ele_sch_total * CDbl(edu_tbl2(0).next_year_money) / all_cost)
             End If
             ' ch_idd counts years from the base date, so each later grade gets one more year of
             ' increase. For example, with up_per 2 at grade 5, year 5 is v and year 6 is v * 1.02.
