@@ -76,7 +76,7 @@ Partial Public Class Form1
             Dim i As Double = 0
             ' Grades before the current one are zeroed. Each later grade gets the same share,
             ' inflated one more year than the grade before it.
-            If Child_edu_tbl6Table(0).sch_status_grade = 6 Then
+            If Child_edu_tbl6Table(0).sch_status_mno = "小学校" And Child_edu_tbl6Table(0).sch_status_grade = 6 Then
                 ele1_fs = 0
                 ele1_val = 0
                 ele2_fs = 0
@@ -91,7 +91,7 @@ Partial Public Class Form1
                 ele6_fs = ele_val_year1
                 ele6_val = Math.Pow(1 + price_up_per / 100, i) * ele_val_year1
             End If
-            If Child_edu_tbl6Table(0).sch_status_grade = 5 Then
+            If Child_edu_tbl6Table(0).sch_status_mno = "小学校" And Child_edu_tbl6Table(0).sch_status_grade = 5 Then
                 ele1_fs = 0
                 ele1_val = 0
                 ele2_fs = 0
@@ -107,7 +107,7 @@ Partial Public Class Form1
                 ele6_fs = ele_val_year1
                 ele6_val = Math.Pow(1 + price_up_per / 100, i) * ele_val_year1
             End If
-            If Child_edu_tbl6Table(0).sch_status_grade = 4 Then
+            If Child_edu_tbl6Table(0).sch_status_mno = "小学校" And Child_edu_tbl6Table(0).sch_status_grade = 4 Then
                 ele1_fs = 0
                 ele1_val = 0
                 ele2_fs = 0
@@ -125,7 +125,7 @@ Partial Public Class Form1
                 ele6_val = Math.Pow(1 + price_up_per / 100, i) * ele_val_year1
 
             End If
-            If Child_edu_tbl6Table(0).sch_status_grade = 3 Then
+            If Child_edu_tbl6Table(0).sch_status_mno = "小学校" And Child_edu_tbl6Table(0).sch_status_grade = 3 Then
                 ele1_fs = 0
                 ele1_val = 0
                 ele2_fs = 0
@@ -143,7 +143,7 @@ Partial Public Class Form1
                 ele6_fs = ele_val_year1
                 ele6_val = Math.Pow(1 + price_up_per / 100, i) * ele_val_year1
             End If
-            If Child_edu_tbl6Table(0).sch_status_grade = 2 Then
+            If Child_edu_tbl6Table(0).sch_status_mno = "小学校" And Child_edu_tbl6Table(0).sch_status_grade = 2 Then
                 ele1_fs = 0
                 ele1_val = 0
                 i = i
@@ -163,7 +163,7 @@ Partial Public Class Form1
                 ele6_val = Math.Pow(1 + price_up_per / 100, i) * ele_val_year1
             End If
 
-            If Child_edu_tbl6Table(0).sch_status_grade = 1 Then
+            If Child_edu_tbl6Table(0).sch_status_mno = "小学校" And Child_edu_tbl6Table(0).sch_status_grade = 1 Then
                 i = i
                 ' Only grade 1 uses the larger first-year share.
                 ele1_fs = ele_val_year
@@ -184,11 +184,11 @@ Partial Public Class Form1
                 ele6_fs = ele_val_year1
                 ele6_val = Math.Pow(1 + price_up_per / 100, i) * ele_val_year1
             End If
-            ' For a child not yet in school, years to grade 1 come from the school-year age. A
+            ' For a child not yet in elementary school, years to grade 1 come from the school-year age. A
             ' birthday up to and including April 1 counts one year older, and a base date up to
             ' and including April 1 still belongs to the previous school year. An age of 4 gives
             ' exponent 3 for grade 1. With no birthday, the age starts at 0.
-            If Child_edu_tbl6Table(0).sch_status_mno = "" Then
+            If Child_edu_tbl6Table(0).sch_status_mno <> "小学校" And Child_edu_tbl6Table(0).sch_status_mno <> "中学校" And Child_edu_tbl6Table(0).sch_status_mno <> "高校" And Child_edu_tbl6Table(0).sch_status_mno <> "大学" Then
                 Dim fam_age, fam_age1 As Double
                 Dim fam_born As String
                 Dim fam_birth() As String
