@@ -220,9 +220,10 @@ Partial Public Class Form1
 
             End If
             ' This block must stay after the grade blocks. When the child has no school status
-            ' yet, it overwrites all six slots, so anything a grade block set is discarded. The
-            ' growth exponent starts at the number of years until the age-7 start instead of at 0.
-            If ele_sch_val8_dt(0).sch_status_mno = "" Then '初任データの開始の場合
+            ' yet, or one before elementary school, it overwrites all six slots, so anything a
+            ' grade block set is discarded. The growth exponent starts at the number of years
+            ' until the age-7 start instead of at 0.
+            If Not (ele_sch_val8_dt(0).sch_status_mno = "小学校" Or ele_sch_val8_dt(0).sch_status_mno = "大学" Or ele_sch_val8_dt(0).sch_status_mno = "高校" Or ele_sch_val8_dt(0).sch_status_mno = "中学校") Then '初任データの開始の場合
 
                 Dim t_day As Double
                 Dim a_year_brith As Double
