@@ -62,7 +62,7 @@ Partial Public Class Form1
                     ' A pupil already past the first year gets an even split over the years left,
                     ' including the current one. Example: school_age 3, grade 2, input 1000001
                     ' spreads over 2 years and gives 500001 per year after Ceiling.
-                    wday1_1_val = Ceiling(CDbl(subeme_chi_edu_high_school_val4.Text) / Convert.ToDouble((sch_kind(0).school_age - GetEme_chi_edu_tbl2Data(0).sch_status_grade) + 1))
+                    wday1_1_val = Ceiling(high_school_amount(subeme_chi_edu_high_school_val4.Text) / Convert.ToDouble((sch_kind(0).school_age - GetEme_chi_edu_tbl2Data(0).sch_status_grade) + 1))
                     wday2_2_val = wday1_1_val
                 Else
                     ' Splits the entered total in proportion to the master first-year and
@@ -72,8 +72,8 @@ Partial Public Class Form1
                     school_yudesita = Convert.ToDouble(sch_kind(0).first_year_money + (sch_kind(0).next_year_money * (sch_kind(0).school_age - 1)))
                     ' Ceiling rounds each year up, so the yearly amounts together can exceed the
                     ' entered total by a few units.
-                    wday1_1_val = Ceiling(CDbl(subeme_chi_edu_high_school_val4.Text) * Convert.ToDouble(sch_kind(0).first_year_money) / school_yudesita)
-                    wday2_2_val = Ceiling(CDbl(subeme_chi_edu_high_school_val4.Text) * Convert.ToDouble(sch_kind(0).next_year_money) / school_yudesita)
+                    wday1_1_val = Ceiling(high_school_amount(subeme_chi_edu_high_school_val4.Text) * Convert.ToDouble(sch_kind(0).first_year_money) / school_yudesita)
+                    wday2_2_val = Ceiling(high_school_amount(subeme_chi_edu_high_school_val4.Text) * Convert.ToDouble(sch_kind(0).next_year_money) / school_yudesita)
                 End If
             ElseIf GetEme_chi_edu_tbl2Data(0).sch_status_mno = "大学" Then
                 ' A pupil already at university gets no high-school cost, so every high value
@@ -82,8 +82,8 @@ Partial Public Class Form1
                 wday2_2_val = wday1_1_val
             Else
                 school_yudesita = Convert.ToDouble(sch_kind(0).first_year_money + (sch_kind(0).next_year_money * (sch_kind(0).school_age - 1)))
-                wday1_1_val = Ceiling(CDbl(subeme_chi_edu_high_school_val4.Text) * Convert.ToDouble(sch_kind(0).first_year_money) / school_yudesita)
-                wday2_2_val = Ceiling(CDbl(subeme_chi_edu_high_school_val4.Text) * Convert.ToDouble(sch_kind(0).next_year_money) / school_yudesita)
+                wday1_1_val = Ceiling(high_school_amount(subeme_chi_edu_high_school_val4.Text) * Convert.ToDouble(sch_kind(0).first_year_money) / school_yudesita)
+                wday2_2_val = Ceiling(high_school_amount(subeme_chi_edu_high_school_val4.Text) * Convert.ToDouble(sch_kind(0).next_year_money) / school_yudesita)
             End If
 
             ' high3 holds the first high-school year and high1 the last. Years already behind the
@@ -236,22 +236,22 @@ Partial Public Class Form1
                 If GetEme_chi_edu_tbl2Data(0).sch_status_grade <> 1 Then
                     ' Even split over the years left, including the current one. Example:
                     ' school_age 3, grade 2, input 1000001 gives 500001 per year.
-                    wday1_1_val = Ceiling(CDbl(subeme_chi_edu_high_school_val5.Text) / Convert.ToDouble((sch_kind(0).school_age - GetEme_chi_edu_tbl2Data(0).sch_status_grade) + 1))
+                    wday1_1_val = Ceiling(high_school_amount(subeme_chi_edu_high_school_val5.Text) / Convert.ToDouble((sch_kind(0).school_age - GetEme_chi_edu_tbl2Data(0).sch_status_grade) + 1))
                     wday2_2_val = wday1_1_val
                 Else
                     ' Splits the total by the first-year to later-year fee ratio. Ceiling can make
                     ' the yearly sum exceed the input slightly.
                     school_yudesita = Convert.ToDouble(sch_kind(0).first_year_money + (sch_kind(0).next_year_money * (sch_kind(0).school_age - 1)))
-                    wday1_1_val = Ceiling(CDbl(subeme_chi_edu_high_school_val5.Text) * Convert.ToDouble(sch_kind(0).first_year_money) / school_yudesita)
-                    wday2_2_val = Ceiling(CDbl(subeme_chi_edu_high_school_val5.Text) * Convert.ToDouble(sch_kind(0).next_year_money) / school_yudesita)
+                    wday1_1_val = Ceiling(high_school_amount(subeme_chi_edu_high_school_val5.Text) * Convert.ToDouble(sch_kind(0).first_year_money) / school_yudesita)
+                    wday2_2_val = Ceiling(high_school_amount(subeme_chi_edu_high_school_val5.Text) * Convert.ToDouble(sch_kind(0).next_year_money) / school_yudesita)
                 End If
             ElseIf GetEme_chi_edu_tbl2Data(0).sch_status_mno = "大学" Then
                 wday1_1_val = 0
                 wday2_2_val = wday1_1_val
             Else
                 school_yudesita = Convert.ToDouble(sch_kind(0).first_year_money + (sch_kind(0).next_year_money * (sch_kind(0).school_age - 1)))
-                wday1_1_val = Ceiling(CDbl(subeme_chi_edu_high_school_val5.Text) * Convert.ToDouble(sch_kind(0).first_year_money) / school_yudesita)
-                wday2_2_val = Ceiling(CDbl(subeme_chi_edu_high_school_val5.Text) * Convert.ToDouble(sch_kind(0).next_year_money) / school_yudesita)
+                wday1_1_val = Ceiling(high_school_amount(subeme_chi_edu_high_school_val5.Text) * Convert.ToDouble(sch_kind(0).first_year_money) / school_yudesita)
+                wday2_2_val = Ceiling(high_school_amount(subeme_chi_edu_high_school_val5.Text) * Convert.ToDouble(sch_kind(0).next_year_money) / school_yudesita)
             End If
 
             Dim student_up_sum As Double = 0
@@ -343,4 +343,11 @@ Partial Public Class Form1
             cals.subeme_chi_edu_all_cal(Me)
         End If
     End Sub
+
+    Private Function high_school_amount(ByVal text As String) As Double
+        If IsNumeric(text) Then
+            Return CDbl(text)
+        End If
+        Return 0
+    End Function
 End Class
