@@ -37,6 +37,8 @@ Partial Public Class Form1
         Dim data_edu1 As moneyDataSet.eme_chi_edu_tblDataTable
         Dim start_idx As Integer
         Dim var_count As Double
+        Dim input_val As Double
+        Double.TryParse(subeme_chi_edu_high_school_val6.Text, input_val)
 
         ' With no master row for the key, nothing is computed, stored or refreshed, although the
         ' edit was already saved above.
@@ -45,9 +47,9 @@ Partial Public Class Form1
                 If childedudt(0).sch_status_grade <> 1 Then
                     ' For grade 2 or later, the amount covers only the remaining years and is
                     ' split evenly, rounded up. Example: school_age 3, grade 2 and 1,000,001 give
-                    ' 2 years of 500,001 each. The text box value is converted implicitly, so
-                    ' empty or non-numeric input throws.
-                    first = Math.Ceiling(subeme_chi_edu_high_school_val6.Text / CDbl(edu_year_dt(0).school_age - childedudt(0).sch_status_grade + 1))
+                    ' 2 years of 500,001 each. Empty or non-numeric input in the text box counts
+                    ' as zero.
+                    first = Math.Ceiling(input_val / CDbl(edu_year_dt(0).school_age - childedudt(0).sch_status_grade + 1))
                     second = first
                 Else
                     ' For grade 1 or a child not yet enrolled, the amount is shared in proportion
@@ -56,8 +58,8 @@ Partial Public Class Form1
                     ' second 400,000. Rounding up can make the stored years total slightly more
                     ' than the amount.
                     sum_val = CDbl(edu_year_dt(0).first_year_money + edu_year_dt(0).next_year_money * (edu_year_dt(0).school_age - 1))
-                    first = Math.Ceiling(subeme_chi_edu_high_school_val6.Text * CDbl(edu_year_dt(0).first_year_money) / sum_val)
-                    second = Math.Ceiling(subeme_chi_edu_high_school_val6.Text * CDbl(edu_year_dt(0).next_year_money) / sum_val)
+                    first = Math.Ceiling(input_val * CDbl(edu_year_dt(0).first_year_money) / sum_val)
+                    second = Math.Ceiling(input_val * CDbl(edu_year_dt(0).next_year_money) / sum_val)
                 End If
             Else
                 ' For university status, high school is finished, so both yearly amounts are zero.
@@ -66,8 +68,8 @@ Partial Public Class Form1
                     second = first
                 Else
                     sum_val = CDbl(edu_year_dt(0).first_year_money + edu_year_dt(0).next_year_money * (edu_year_dt(0).school_age - 1))
-                    first = Math.Ceiling(subeme_chi_edu_high_school_val6.Text * CDbl(edu_year_dt(0).first_year_money) / sum_val)
-                    second = Math.Ceiling(subeme_chi_edu_high_school_val6.Text * CDbl(edu_year_dt(0).next_year_money) / sum_val)
+                    first = Math.Ceiling(input_val * CDbl(edu_year_dt(0).first_year_money) / sum_val)
+                    second = Math.Ceiling(input_val * CDbl(edu_year_dt(0).next_year_money) / sum_val)
                 End If
             End If
 
@@ -209,16 +211,18 @@ Partial Public Class Form1
         Dim data_edu1 As moneyDataSet.eme_chi_edu_tblDataTable
         Dim start_idx As Integer
         Dim var_count As Double
+        Dim input_val As Double
+        Double.TryParse(subeme_chi_edu_high_school_val7.Text, input_val)
 
         If edu_year_dt.Rows.Count > 0 Then
             If childedudt(0).sch_status_mno = "高校" Then
                 If childedudt(0).sch_status_grade <> 1 Then
-                    first = Math.Ceiling(subeme_chi_edu_high_school_val7.Text / CDbl(edu_year_dt(0).school_age - childedudt(0).sch_status_grade + 1))
+                    first = Math.Ceiling(input_val / CDbl(edu_year_dt(0).school_age - childedudt(0).sch_status_grade + 1))
                     second = first
                 Else
                     sum_val = CDbl(edu_year_dt(0).first_year_money + edu_year_dt(0).next_year_money * (edu_year_dt(0).school_age - 1))
-                    first = Math.Ceiling(subeme_chi_edu_high_school_val7.Text * CDbl(edu_year_dt(0).first_year_money) / sum_val)
-                    second = Math.Ceiling(subeme_chi_edu_high_school_val7.Text * CDbl(edu_year_dt(0).next_year_money) / sum_val)
+                    first = Math.Ceiling(input_val * CDbl(edu_year_dt(0).first_year_money) / sum_val)
+                    second = Math.Ceiling(input_val * CDbl(edu_year_dt(0).next_year_money) / sum_val)
                 End If
             Else
                 If childedudt(0).sch_status_mno = "大学" Then
@@ -226,8 +230,8 @@ Partial Public Class Form1
                     second = first
                 Else
                     sum_val = CDbl(edu_year_dt(0).first_year_money + edu_year_dt(0).next_year_money * (edu_year_dt(0).school_age - 1))
-                    first = Math.Ceiling(subeme_chi_edu_high_school_val7.Text * CDbl(edu_year_dt(0).first_year_money) / sum_val)
-                    second = Math.Ceiling(subeme_chi_edu_high_school_val7.Text * CDbl(edu_year_dt(0).next_year_money) / sum_val)
+                    first = Math.Ceiling(input_val * CDbl(edu_year_dt(0).first_year_money) / sum_val)
+                    second = Math.Ceiling(input_val * CDbl(edu_year_dt(0).next_year_money) / sum_val)
                 End If
             End If
 
