@@ -21,6 +21,7 @@ Partial Public Class Form1
         Dim edu_up_per As Decimal                           '教育費上昇率
         Dim cost_u As Double
         Dim cost_n As Double
+        If IsNumeric(Me.subeme_chi_edu_college_school_val2.Text) Then cost = CDbl(Me.subeme_chi_edu_college_school_val2.Text)
 
         'データバインドビューの更新
         Me.Eme_chi_edu_tbl2_2BindingSource.EndEdit()
@@ -74,7 +75,7 @@ Partial Public Class Form1
                             ' Splits the input evenly over the years left, including the current
                             ' one. Four years at grade 3 with 1,000,000 gives 500,000 a year. If
                             ' the grade is above school_age, both shares stay 0.
-                            cost_u = Math.Ceiling(CDbl(Me.subeme_chi_edu_college_school_val2.Text) / (em_dt(0).school_age - er2_dt(0).sch_status_grade + 1))
+                            cost_u = Math.Ceiling(cost / (em_dt(0).school_age - er2_dt(0).sch_status_grade + 1))
                             cost_n = cost_u
                         End If
                     Else
@@ -88,13 +89,13 @@ Partial Public Class Form1
                             ' 4,500,000. An input of 3,000,000 gives 1,000,000, then 666,667 a
                             ' year. Rounding up each year can push the sum a few units past the
                             ' input.
-                            cost_u = Math.Ceiling(CDbl(Me.subeme_chi_edu_college_school_val2.Text) * CDbl(em_dt(0).first_year_money + em_dt(0).send_money) / cnt_all_val_wik)
-                            cost_n = Math.Ceiling(CDbl(Me.subeme_chi_edu_college_school_val2.Text) * CDbl(em_dt(0).next_year_money + em_dt(0).send_money) / cnt_all_val_wik)
+                            cost_u = Math.Ceiling(cost * CDbl(em_dt(0).first_year_money + em_dt(0).send_money) / cnt_all_val_wik)
+                            cost_n = Math.Ceiling(cost * CDbl(em_dt(0).next_year_money + em_dt(0).send_money) / cnt_all_val_wik)
                         Else
                             Dim cnt_all_val_wok As Double
                             cnt_all_val_wok = CDbl(em_dt(0).first_year_money + em_dt(0).next_year_money * (em_dt(0).school_age - 1))
-                            cost_u = Math.Ceiling(CDbl(Me.subeme_chi_edu_college_school_val2.Text) * CDbl(em_dt(0).first_year_money) / cnt_all_val_wok)
-                            cost_n = Math.Ceiling(CDbl(Me.subeme_chi_edu_college_school_val2.Text) * CDbl(em_dt(0).next_year_money) / cnt_all_val_wok)
+                            cost_u = Math.Ceiling(cost * CDbl(em_dt(0).first_year_money) / cnt_all_val_wok)
+                            cost_n = Math.Ceiling(cost * CDbl(em_dt(0).next_year_money) / cnt_all_val_wok)
                         End If
                     End If
                 Else
@@ -103,13 +104,13 @@ Partial Public Class Form1
                     If er2_dt(0).area_mno = "仕送り" Then
                         Dim cnt_all_val_wik As Double
                         cnt_all_val_wik = CDbl(em_dt(0).first_year_money + em_dt(0).send_money + (em_dt(0).next_year_money + em_dt(0).send_money) * (em_dt(0).school_age - 1))
-                        cost_u = Math.Ceiling(CDbl(Me.subeme_chi_edu_college_school_val2.Text) * CDbl(em_dt(0).first_year_money + em_dt(0).send_money) / cnt_all_val_wik)
-                        cost_n = Math.Ceiling(CDbl(Me.subeme_chi_edu_college_school_val2.Text) * CDbl(em_dt(0).next_year_money + em_dt(0).send_money) / cnt_all_val_wik)
+                        cost_u = Math.Ceiling(cost * CDbl(em_dt(0).first_year_money + em_dt(0).send_money) / cnt_all_val_wik)
+                        cost_n = Math.Ceiling(cost * CDbl(em_dt(0).next_year_money + em_dt(0).send_money) / cnt_all_val_wik)
                     Else
                         Dim cnt_all_val_wok As Double
                         cnt_all_val_wok = CDbl(em_dt(0).first_year_money + em_dt(0).next_year_money * (em_dt(0).school_age - 1))
-                        cost_u = Math.Ceiling(CDbl(Me.subeme_chi_edu_college_school_val2.Text) * CDbl(em_dt(0).first_year_money) / cnt_all_val_wok)
-                        cost_n = Math.Ceiling(CDbl(Me.subeme_chi_edu_college_school_val2.Text) * CDbl(em_dt(0).next_year_money) / cnt_all_val_wok)
+                        cost_u = Math.Ceiling(cost * CDbl(em_dt(0).first_year_money) / cnt_all_val_wok)
+                        cost_n = Math.Ceiling(cost * CDbl(em_dt(0).next_year_money) / cnt_all_val_wok)
                     End If
                 End If
             End If
