@@ -312,6 +312,17 @@ Partial Public Class Form1
 
             End If
 
+            If Not .Item(0).Ischild_edu_chkNull Then
+                If .Item(0).child_edu_chk = False And sqlrdr51.Rows.Count = 0 Then
+                    sqrdr_x = 1
+                End If
+            Else
+                If sqlrdr51.Rows.Count = 0 Then
+                    sqrdr_x = 1
+                End If
+
+            End If
+
         End With
 
         If sqrdr_x = 1 Then
