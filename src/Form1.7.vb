@@ -194,10 +194,10 @@ Partial Public Class Form1
                 ele6_upval = ((1 + (up_per / 100)) ^ (ck)) * ele_school_val12
 
             End If
-            ' An empty status is treated as not yet in school. The first year is escalated by the
+            ' An empty or pre-school status is treated as not yet in school. The first year is escalated by the
             ' number of years until first grade, and each later year by one more. This block runs
             ' after the grade blocks, so its values replace theirs.
-            If oDt_child_edu_tbl.Item(0).sch_status_mno = "" Then
+            If oDt_child_edu_tbl.Item(0).sch_status_mno <> "小学校" And oDt_child_edu_tbl.Item(0).sch_status_mno <> "大学" And oDt_child_edu_tbl.Item(0).sch_status_mno <> "高校" And oDt_child_edu_tbl.Item(0).sch_status_mno <> "中学校" Then
                 Dim myNenrei As Double
                 ' With no birthday, the age stays 0 apart from the base-date step, so escalation
                 ' starts at 7 or 8 years.
@@ -240,7 +240,7 @@ Partial Public Class Form1
                 ele6_val = ele_school_val12
                 ele6_upval = ((1 + (up_per / 100)) ^ (ck)) * ele_school_val12
             End If
-            ' If the grade is outside 1 to 6 and the status is not empty, all twelve values keep
+            ' If the grade is outside 1 to 6 and the status is elementary or later, all twelve values keep
             ' their default of 0, and those zeros are saved.
             Me.Child_edu_tblTableAdapter.ele_val_up(ele1_val, _
                                        ele2_val, _
