@@ -43,6 +43,8 @@ Partial Public Class Form1
         fam_st_staff_adp = Fam_stru_tblTableAdapter.GetDataBy1(plan_sel_family_no.Text, sel_fami_pat_no.Text, eme_chi_edu_adp1(0).child_edu_fs_no)
 
         Dim first_year1, next_year1, all_money1 As Double
+        Dim college_val As Double
+        Double.TryParse(subeme_chi_edu_college_school_val4.Text, college_val)
         Dim ss As String
         ' The master lookup key is "大学" plus the college type. Only 私立 with a non-empty study
         ' field also appends that field.
@@ -79,7 +81,7 @@ Partial Public Class Form1
                     If eme_chi_edu_adp1(0).sch_status_grade <> 1 Then
 
                         If edu_real_adp(0).school_age >= eme_chi_edu_adp1(0).sch_status_grade Then
-                            first_year1 = Math.Ceiling(subeme_chi_edu_college_school_val4.Text / (edu_real_adp(0).school_age - eme_chi_edu_adp1(0).sch_status_grade + 1))
+                            first_year1 = Math.Ceiling(college_val / (edu_real_adp(0).school_age - eme_chi_edu_adp1(0).sch_status_grade + 1))
 
                             next_year1 = first_year1
                         End If
@@ -93,24 +95,24 @@ Partial Public Class Form1
                             ' 800,000, no send money and 4 years gives a base of 3,400,000.
                             ' Entering 3,400,000 then yields 1,000,000 and 800,000.
                             all_money1 = edu_real_adp(0).first_year_money + edu_real_adp(0).send_money + (edu_real_adp(0).next_year_money + edu_real_adp(0).send_money) * (edu_real_adp(0).school_age - 1)
-                            first_year1 = Math.Ceiling(subeme_chi_edu_college_school_val4.Text * (edu_real_adp(0).first_year_money + edu_real_adp(0).send_money) / all_money1)
-                            next_year1 = Math.Ceiling(subeme_chi_edu_college_school_val4.Text * (edu_real_adp(0).next_year_money + edu_real_adp(0).send_money) / all_money1)
+                            first_year1 = Math.Ceiling(college_val * (edu_real_adp(0).first_year_money + edu_real_adp(0).send_money) / all_money1)
+                            next_year1 = Math.Ceiling(college_val * (edu_real_adp(0).next_year_money + edu_real_adp(0).send_money) / all_money1)
                         Else
                             all_money1 = edu_real_adp(0).first_year_money + edu_real_adp(0).next_year_money * (edu_real_adp(0).school_age - 1)
-                            first_year1 = Math.Ceiling(subeme_chi_edu_college_school_val4.Text * edu_real_adp(0).first_year_money / all_money1)
-                            next_year1 = Math.Ceiling(subeme_chi_edu_college_school_val4.Text * edu_real_adp(0).next_year_money / all_money1)
+                            first_year1 = Math.Ceiling(college_val * edu_real_adp(0).first_year_money / all_money1)
+                            next_year1 = Math.Ceiling(college_val * edu_real_adp(0).next_year_money / all_money1)
                         End If
 
                     End If
                 Else
                     If eme_chi_edu_adp1(0).area_mno = "仕送り" Then
                         all_money1 = edu_real_adp(0).first_year_money + edu_real_adp(0).send_money + (edu_real_adp(0).next_year_money + edu_real_adp(0).send_money) * (edu_real_adp(0).school_age - 1)
-                        first_year1 = Math.Ceiling(subeme_chi_edu_college_school_val4.Text * (edu_real_adp(0).first_year_money + edu_real_adp(0).send_money) / all_money1)
-                        next_year1 = Math.Ceiling(subeme_chi_edu_college_school_val4.Text * (edu_real_adp(0).next_year_money + edu_real_adp(0).send_money) / all_money1)
+                        first_year1 = Math.Ceiling(college_val * (edu_real_adp(0).first_year_money + edu_real_adp(0).send_money) / all_money1)
+                        next_year1 = Math.Ceiling(college_val * (edu_real_adp(0).next_year_money + edu_real_adp(0).send_money) / all_money1)
                     Else
                         all_money1 = edu_real_adp(0).first_year_money + edu_real_adp(0).next_year_money * (edu_real_adp(0).school_age - 1)
-                        first_year1 = Math.Ceiling(subeme_chi_edu_college_school_val4.Text * edu_real_adp(0).first_year_money / all_money1)
-                        next_year1 = Math.Ceiling(subeme_chi_edu_college_school_val4.Text * edu_real_adp(0).next_year_money / all_money1)
+                        first_year1 = Math.Ceiling(college_val * edu_real_adp(0).first_year_money / all_money1)
+                        next_year1 = Math.Ceiling(college_val * edu_real_adp(0).next_year_money / all_money1)
                     End If
                 End If
             End If
