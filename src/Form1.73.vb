@@ -41,6 +41,8 @@ Partial Public Class Form1
         Dim fir_sch_gra, next_sch_gra, amount_pay, hos_up_m, n_up_y, uni_val_up1, next_val_up1, third_val_up1, fourth_val_up1, fifth_val_up1, sixth_val_up1 As Double
         Dim uni_val_up6_m1, uni_val_up6_m2, uni_val_up6_m3, uni_val_up6_m4, uni_val_up6_m5, uni_val_up6_m6 As Double
         Dim ch_s_gra_val As Double
+        Dim input_val As Double
+        Double.TryParse(Me.subeme_chi_edu_college_school_val7.Text, input_val)
         Dim i As Integer
         Dim dtd As moneyDataSet.edu_mstDataTable
         ' Lookup key is "大学" plus the college kind. The study kind is appended only for "私立" with
@@ -69,31 +71,31 @@ Partial Public Class Form1
                             ' yields 180 and 140 (180 + 140*3 = 600). Ceiling can push the sum
                             ' slightly above the entered total.
                             as1 = dtd(0).first_year_money + dtd(0).send_money + (dtd(0).next_year_money + dtd(0).send_money) * (dtd(0).school_age - 1)
-                            fir_sch_gra = Math.Ceiling(CDbl(Me.subeme_chi_edu_college_school_val7.Text) * (dtd(0).first_year_money + dtd(0).send_money) / as1)
-                            next_sch_gra = Math.Ceiling(CDbl(Me.subeme_chi_edu_college_school_val7.Text) * (dtd(0).next_year_money + dtd(0).send_money) / as1)
+                            fir_sch_gra = Math.Ceiling(input_val * (dtd(0).first_year_money + dtd(0).send_money) / as1)
+                            next_sch_gra = Math.Ceiling(input_val * (dtd(0).next_year_money + dtd(0).send_money) / as1)
                         Else
                             ' Same split without send_money. Example: 80, 60, school_age 4 gives
                             ' as1 = 260. An entered 520 yields 160 and 120.
                             as1 = CDbl(dtd(0).first_year_money + dtd(0).next_year_money * (dtd(0).school_age - 1))
-                            fir_sch_gra = Math.Ceiling(CDbl(Me.subeme_chi_edu_college_school_val7.Text) * dtd(0).first_year_money / as1)
-                            next_sch_gra = Math.Ceiling(CDbl(Me.subeme_chi_edu_college_school_val7.Text) * dtd(0).next_year_money / as1)
+                            fir_sch_gra = Math.Ceiling(input_val * dtd(0).first_year_money / as1)
+                            next_sch_gra = Math.Ceiling(input_val * dtd(0).next_year_money / as1)
                         End If
                     ElseIf dtd(0).school_age >= dtc(0).sch_status_grade Then  'Next_college_school_1
                         ' Already past the first year, so the total is shared equally over the
                         ' remaining years. Example: 600, school_age 4, grade 3 gives 2 years of
                         ' 300. If the grade exceeds school_age, both amounts stay 0.
-                        fir_sch_gra = Math.Ceiling(CDbl(Me.subeme_chi_edu_college_school_val7.Text) / CDbl(dtd(0).school_age - dtc(0).sch_status_grade + 1))
+                        fir_sch_gra = Math.Ceiling(input_val / CDbl(dtd(0).school_age - dtc(0).sch_status_grade + 1))
                         next_sch_gra = fir_sch_gra
                     End If
                 Else
                     If dtc(0).area_mno = "仕送り" Then
                         as1 = dtd(0).first_year_money + dtd(0).send_money + (dtd(0).next_year_money + dtd(0).send_money) * (dtd(0).school_age - 1)
-                        fir_sch_gra = Math.Ceiling(CDbl(Me.subeme_chi_edu_college_school_val7.Text) * (dtd(0).first_year_money + dtd(0).send_money) / as1)
-                        next_sch_gra = Math.Ceiling(CDbl(Me.subeme_chi_edu_college_school_val7.Text) * (dtd(0).next_year_money + dtd(0).send_money) / as1)
+                        fir_sch_gra = Math.Ceiling(input_val * (dtd(0).first_year_money + dtd(0).send_money) / as1)
+                        next_sch_gra = Math.Ceiling(input_val * (dtd(0).next_year_money + dtd(0).send_money) / as1)
                     Else
                         as1 = CDbl(dtd(0).first_year_money + dtd(0).next_year_money * (dtd(0).school_age - 1))
-                        fir_sch_gra = Math.Ceiling(CDbl(Me.subeme_chi_edu_college_school_val7.Text) * CDbl(dtd(0).first_year_money) / as1)
-                        next_sch_gra = Math.Ceiling(CDbl(Me.subeme_chi_edu_college_school_val7.Text) * CDbl(dtd(0).next_year_money) / as1)
+                        fir_sch_gra = Math.Ceiling(input_val * CDbl(dtd(0).first_year_money) / as1)
+                        next_sch_gra = Math.Ceiling(input_val * CDbl(dtd(0).next_year_money) / as1)
                     End If
                 End If
             End If
