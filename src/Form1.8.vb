@@ -199,8 +199,8 @@ Partial Public Class Form1
             End If
 
             ' This block runs after the grade blocks and overwrites all six years, so for an empty
-            ' status the stored grade has no effect on the result.
-            If child_edu_tbl8_DataTable(0).sch_status_mno = "" Then
+            ' status, or any status before elementary school, the stored grade has no effect.
+            If child_edu_tbl8_DataTable(0).sch_status_mno <> "小学校" And child_edu_tbl8_DataTable(0).sch_status_mno <> "大学" And child_edu_tbl8_DataTable(0).sch_status_mno <> "高校" And child_edu_tbl8_DataTable(0).sch_status_mno <> "中学校" Then
                 Dim gap_month As Double
                 If fam_stru_tblDataTable(0).Isfam_birthdayNull = False Then
                     Dim fam_birthday As String = fam_stru_tblDataTable(0).fam_birthday '1971/9/19
@@ -219,7 +219,7 @@ Partial Public Class Form1
                 If (CType(Base_date(1), Double) = 4 And CType(Base_date(2), Double) = 1) Or CType(Base_date(1), Double) < 4 Then
                     gap_month -= 1
                 End If
-                ' For an empty status the exponent is 7 minus gap_month, which is the number of
+                ' Before elementary school the exponent is 7 minus gap_month, which is the number of
                 ' years until first grade. With a base year five after the birth year, a September
                 ' birthday and a May base date, gap_month is 5, so year 1 is grown by 2 years and
                 ' year 6 by 7.
