@@ -365,6 +365,8 @@ Partial Public Class Form1
         Catch Win32Ex As System.Exception
             MessageBox.Show(Win32Ex.Message, _
                 "エラー", MessageBoxButtons.OK)
+        Finally
+            proc.Dispose()
         End Try
     End Sub
 
@@ -389,6 +391,8 @@ Partial Public Class Form1
         Catch Win32Ex As System.Exception
             MessageBox.Show(Win32Ex.Message, _
                 "エラー", MessageBoxButtons.OK)
+        Finally
+            proc.Dispose()
         End Try
     End Sub
 
@@ -413,6 +417,8 @@ Partial Public Class Form1
         Catch Win32Ex As System.Exception
             MessageBox.Show(Win32Ex.Message, _
                 "エラー", MessageBoxButtons.OK)
+        Finally
+            proc.Dispose()
         End Try
     End Sub
 
@@ -437,6 +443,8 @@ Partial Public Class Form1
         Catch Win32Ex As System.Exception
             MessageBox.Show(Win32Ex.Message, _
                 "エラー", MessageBoxButtons.OK)
+        Finally
+            proc.Dispose()
         End Try
     End Sub
 
@@ -461,6 +469,8 @@ Partial Public Class Form1
         Catch Win32Ex As System.Exception
             MessageBox.Show(Win32Ex.Message, _
                 "エラー", MessageBoxButtons.OK)
+        Finally
+            proc.Dispose()
         End Try
     End Sub
 
@@ -485,6 +495,8 @@ Partial Public Class Form1
         Catch Win32Ex As System.Exception
             MessageBox.Show(Win32Ex.Message, _
                 "エラー", MessageBoxButtons.OK)
+        Finally
+            proc.Dispose()
         End Try
     End Sub
 
@@ -509,6 +521,8 @@ Partial Public Class Form1
         Catch Win32Ex As System.Exception
             MessageBox.Show(Win32Ex.Message, _
                 "エラー", MessageBoxButtons.OK)
+        Finally
+            proc.Dispose()
         End Try
     End Sub
 
