@@ -256,7 +256,7 @@ Partial Public Class Form1
 
             ' Not yet in school: this runs after the grade blocks and overwrites all twelve
             ' values, with the first grade shifted later by the years remaining until entry.
-            If Eme_chi_edu_tbl3_4DataTable1.Item(0).sch_status_mno = "" Then
+            If Not (Eme_chi_edu_tbl3_4DataTable1.Item(0).sch_status_mno = "小学校" Or Eme_chi_edu_tbl3_4DataTable1.Item(0).sch_status_mno = "大学" Or Eme_chi_edu_tbl3_4DataTable1.Item(0).sch_status_mno = "高校" Or Eme_chi_edu_tbl3_4DataTable1.Item(0).sch_status_mno = "中学校") Then
 
                 Dim child_edu_age_down1 As Double
 
