@@ -35,6 +35,8 @@ Partial Public Class Form1
         Dim nen As Double
         Dim zu As Double
         Dim grade_offset As Integer
+        Dim input_val As Double
+        Double.TryParse(maininc_chi_edu_ele_school_val5.Text, input_val)
 
         ' Commit the edited amount to the database before the reads below. Otherwise GetData would
         ' return the value from before the edit.
@@ -60,24 +62,24 @@ Partial Public Class Form1
                 If edu_tbl3_5(0).sch_status_grade <> 1 Then
                     ' The amount is spread evenly over the remaining years, counting the current
                     ' grade. Example: with school_age 6 and grade 3 it is divided by 4, so 100000
-                    ' gives 25000 a year. Ceiling rounds up, and text that is not a number throws.
-                    valmoney1 = Math.Ceiling(maininc_chi_edu_ele_school_val5.Text / (edu_mst(0).school_age - edu_tbl3_5(0).sch_status_grade + 1))
+                    ' gives 25000 a year. Ceiling rounds up.
+                    valmoney1 = Math.Ceiling(input_val / (edu_mst(0).school_age - edu_tbl3_5(0).sch_status_grade + 1))
                     valmoney2 = valmoney1
                 Else
                     ' The amount is split in proportion to the master's first-year and later-year
                     ' costs. Example: with 150 and 100 over 6 years, the sum is 650, so 65000
                     ' gives 15000 for the first year and 10000 for each later year.
                     sum_money = edu_mst(0).first_year_money + edu_mst(0).next_year_money * (edu_mst(0).school_age - 1)   '6年間の合計
-                    valmoney1 = Math.Ceiling(maininc_chi_edu_ele_school_val5.Text * edu_mst(0).first_year_money / sum_money)
-                    valmoney2 = Math.Ceiling(maininc_chi_edu_ele_school_val5.Text * edu_mst(0).next_year_money / sum_money)
+                    valmoney1 = Math.Ceiling(input_val * edu_mst(0).first_year_money / sum_money)
+                    valmoney2 = Math.Ceiling(input_val * edu_mst(0).next_year_money / sum_money)
                 End If
             ElseIf edu_tbl3_5(0).sch_status_mno = "大学" Or edu_tbl3_5(0).sch_status_mno = "高校" Or edu_tbl3_5(0).sch_status_mno = "中学校" Then
                 valmoney1 = 0               '学年
                 valmoney2 = valmoney1
             Else
                 sum_money = edu_mst(0).first_year_money + edu_mst(0).next_year_money * (edu_mst(0).school_age - 1)   '6年間の合計
-                valmoney1 = Math.Ceiling(maininc_chi_edu_ele_school_val5.Text * edu_mst(0).first_year_money / sum_money)
-                valmoney2 = Math.Ceiling(maininc_chi_edu_ele_school_val5.Text * edu_mst(0).next_year_money / sum_money)
+                valmoney1 = Math.Ceiling(input_val * edu_mst(0).first_year_money / sum_money)
+                valmoney2 = Math.Ceiling(input_val * edu_mst(0).next_year_money / sum_money)
             End If
             ' i counts years from now. The current grade gets exponent 0 and each later grade one
             ' more. Grades already passed stay 0.
