@@ -21,8 +21,8 @@ Partial Public Class Form1
         dtm10 = Fam_pat_tblTableAdapter.GetDataBy1(CType(plan_sel_family_no.Text, Integer?), CType(sel_fami_pat_no.Text, Integer?))
 
         Dim tmptime() As String
-        ' base_date splits into year, month and day parts. They are used only when the status is
-        ' empty.
+        ' base_date splits into year, month and day parts. They are used only when the child is
+        ' not yet in school.
         tmptime = Split(dtm10.Item(0).base_date, "/")
 
         Dim dtm18 As moneyDataSet.increase_budget_pay_tblDataTable
@@ -35,6 +35,8 @@ Partial Public Class Form1
         dtm9 = Fam_stru_tblTableAdapter.GetDataBy1(CType(plan_sel_family_no.Text, Integer?), CType(sel_fami_pat_no.Text, Integer?), dtfc6.Item(0).child_edu_fs_no)
 
         Dim tmp4, tmp5, tmp6 As Double
+        Dim input_val As Double
+        Double.TryParse(maininc_chi_edu_ele_school_val6.Text, input_val)
         ' The master is looked up by this literal prefix joined with ele_school_mno.
         Dim tmp12 As String = "小学校" + dtfc6.Item(0).ele_school_mno
 
@@ -51,7 +53,7 @@ Partial Public Class Form1
                 If dtfc6.Item(0).sch_status_grade <> 1 Then
                     ' Even split over the remaining years, rounded up. For example, 600000 with
                     ' school_age 6 at grade 3 gives 4 years of 150000 each.
-                    tmp4 = Math.Ceiling(CType(maininc_chi_edu_ele_school_val6.Text, Double) / (tabl7.Item(0).school_age - CType(dtfc6.Item(0).sch_status_grade, Decimal) + 1))
+                    tmp4 = Math.Ceiling(input_val / (tabl7.Item(0).school_age - CType(dtfc6.Item(0).sch_status_grade, Decimal) + 1))
                     tmp5 = tmp4
                 Else
                     ' The entered total is split in proportion to the master first-year and
@@ -59,8 +61,8 @@ Partial Public Class Form1
                     ' 650, so 650000 splits into 150000 for the first year and 100000 for each
                     ' later year. Rounding up can make the yearly sum exceed the entered value.
                     tmp6 = (tabl7.Item(0).first_year_money + tabl7.Item(0).next_year_money * (tabl7.Item(0).school_age - 1))
-                    tmp4 = Math.Ceiling(CType(maininc_chi_edu_ele_school_val6.Text, Double) * tabl7.Item(0).first_year_money / tmp6)
-                    tmp5 = Math.Ceiling(CType(maininc_chi_edu_ele_school_val6.Text, Double) * tabl7.Item(0).next_year_money / tmp6)
+                    tmp4 = Math.Ceiling(input_val * tabl7.Item(0).first_year_money / tmp6)
+                    tmp5 = Math.Ceiling(input_val * tabl7.Item(0).next_year_money / tmp6)
                 End If
             ElseIf dtfc6.Item(0).sch_status_mno = "大学" Or dtfc6.Item(0).sch_status_mno = "高校" Or dtfc6.Item(0).sch_status_mno = "中学校" Then
                 ' Both amounts are zero, so every grade block below stores zeros.
@@ -70,8 +72,8 @@ Partial Public Class Form1
 
                 ' Any other status, including empty, uses the full weighted split as in grade 1.
                 tmp6 = tabl7.Item(0).first_year_money + tabl7.Item(0).next_year_money * (tabl7.Item(0).school_age - 1)
-                tmp4 = Math.Ceiling(CType(maininc_chi_edu_ele_school_val6.Text, Double) * tabl7.Item(0).first_year_money / tmp6)
-                tmp5 = Math.Ceiling(CType(maininc_chi_edu_ele_school_val6.Text, Double) * tabl7.Item(0).next_year_money / tmp6)
+                tmp4 = Math.Ceiling(input_val * tabl7.Item(0).first_year_money / tmp6)
+                tmp5 = Math.Ceiling(input_val * tabl7.Item(0).next_year_money / tmp6)
             End If
 
             ' in_cnt is the inflation exponent, counted in years from now. The current grade uses
@@ -166,7 +168,7 @@ Partial Public Class Form1
                 tmp100 = tmp5
                 tmp18 = ((Decimal.One + (up) / 100) ^ in_cnt) * tmp5
             End If
-            ' Only this block and the empty-status block use tmp4, the weighted first-year amount.
+            ' Only this block and the not-yet-in-school block use tmp4, the weighted first-year amount.
             If dtfc6.Item(0).sch_status_grade = 1 Then
                 in_cnt = in_cnt
                 tmp11 = tmp4
@@ -187,9 +189,9 @@ Partial Public Class Form1
                 tmp100 = tmp5
                 tmp18 = ((Decimal.One + (up) / 100) ^ in_cnt) * tmp5
             End If
-            ' An empty status means the child is not yet in school. This block overwrites all
-            ' twelve values set by any grade block above.
-            If dtfc6.Item(0).sch_status_mno = "" Then
+            ' An empty status, or any status other than the four school levels, means the child is
+            ' not yet in school. This block overwrites all twelve values set by any grade block above.
+            If dtfc6.Item(0).sch_status_mno <> "小学校" And dtfc6.Item(0).sch_status_mno <> "大学" And dtfc6.Item(0).sch_status_mno <> "高校" And dtfc6.Item(0).sch_status_mno <> "中学校" Then
                 ' With no birthday, in_count stays 0, so the first year is 7 or 8 years out.
                 If dtm9.Item(0).Isfam_birthdayNull = False Then
                     Dim avy() As String
