@@ -198,10 +198,11 @@ Partial Public Class Form1
                 ele6_val = next_val
                 ele6_upval = Pow(ToDouble(1 + edui_up_per / 100), exp) * next_val
             End If
-            ' An empty status means the child has not started elementary school. This block runs
+            ' Any status other than elementary, middle, high school or university, including
+            ' empty, means the child has not started elementary school. This block runs
             ' after the grade branches and replaces all six values, counting the exponent from the
             ' base date to the first elementary year.
-            If eme_chi_edu_tbl3_8_Table(0).sch_status_mno = "" Then
+            If eme_chi_edu_tbl3_8_Table(0).sch_status_mno <> "小学校" And eme_chi_edu_tbl3_8_Table(0).sch_status_mno <> "中学校" And eme_chi_edu_tbl3_8_Table(0).sch_status_mno <> "高校" And eme_chi_edu_tbl3_8_Table(0).sch_status_mno <> "大学" Then
                 Dim nen_sa As Double
                 If (fam_fs_bd_Table(0).Isfam_birthdayNull() = False) Then
                     Dim birth_day_Str As String = fam_fs_bd_Table(0).fam_birthday
