@@ -32,6 +32,9 @@ Partial Public Class Form1
         mid_school = "中学校" + child_edu_tbl_up(0).mid_school_mno
         edu_money = Edu_mstTableAdapter.GetData(mid_school)
 
+        Dim mid_input As Double = 0
+        If IsNumeric(chi_edu_mid_school_val3.Text) Then mid_input = CDbl(chi_edu_mid_school_val3.Text)
+
         ' With no master row the handler stops before anything is recalculated, though the edit
         ' above is already saved.
         If edu_money.Rows.Count > 0 Then
@@ -49,14 +52,14 @@ Partial Public Class Form1
                 ' for the first year and 300,000 for each later year. Ceiling can push the yearly
                 ' amounts slightly above the input.
                 sum_grade = edu_money(0).first_year_money + edu_money(0).next_year_money * (edu_money(0).school_age - 1)
-                ' The text box value is converted to a number implicitly, so non-numeric text
-                ' raises an exception here.
-                mid_school_val_x = Math.Ceiling(chi_edu_mid_school_val3.Text * edu_money(0).first_year_money / sum_grade)
-                mid_school_val_y = Math.Ceiling(chi_edu_mid_school_val3.Text * edu_money(0).next_year_money / sum_grade)
+                ' The text box value is read through mid_input, so empty or non-numeric text
+                ' counts as 0 here.
+                mid_school_val_x = Math.Ceiling(mid_input * edu_money(0).first_year_money / sum_grade)
+                mid_school_val_y = Math.Ceiling(mid_input * edu_money(0).next_year_money / sum_grade)
             Else
                 ' From the second grade on, the input covers only the remaining years, split
                 ' evenly. For example, school_age 3 and grade 2 give 2 years.
-                mid_school_val_x = Math.Ceiling(chi_edu_mid_school_val3.Text / (edu_money(0).school_age - child_edu_tbl_up(0).sch_status_grade + 1))
+                mid_school_val_x = Math.Ceiling(mid_input / (edu_money(0).school_age - child_edu_tbl_up(0).sch_status_grade + 1))
                 mid_school_val_y = mid_school_val_x
             End If
 
@@ -71,8 +74,8 @@ Partial Public Class Form1
             ' Any other status is treated as the full stage, with the same weighted split as a
             ' first grader.
             sum_grade = edu_money(0).first_year_money + edu_money(0).next_year_money * (edu_money(0).school_age - 1)
-            mid_school_val_x = Math.Ceiling(chi_edu_mid_school_val3.Text * edu_money(0).first_year_money / sum_grade)
-            mid_school_val_y = Math.Ceiling(chi_edu_mid_school_val3.Text * edu_money(0).next_year_money / sum_grade)
+            mid_school_val_x = Math.Ceiling(mid_input * edu_money(0).first_year_money / sum_grade)
+            mid_school_val_y = Math.Ceiling(mid_input * edu_money(0).next_year_money / sum_grade)
         End If
 
         ' bd, bc and bb hold the first-, second- and third-year amounts, and bg, bf and be hold
@@ -116,7 +119,7 @@ Partial Public Class Form1
 
         ' This block runs after the grade blocks and replaces their values for a child not yet in
         ' middle school.
-        If child_edu_tbl_up(0).sch_status_mno = "" Or child_edu_tbl_up(0).sch_status_mno = "小学校" Then
+        If child_edu_tbl_up(0).sch_status_mno <> "中学校" And child_edu_tbl_up(0).sch_status_mno <> "高校" And child_edu_tbl_up(0).sch_status_mno <> "大学" Then
             Dim childbir() As String
             Dim base, st As Double
             'nullチェック
@@ -214,6 +217,9 @@ Partial Public Class Form1
         mid_school = "中学校" + child_edu_tbl_up(0).mid_school_mno
         edu_money = Edu_mstTableAdapter.GetData(mid_school)
 
+        Dim mid_input As Double = 0
+        If IsNumeric(chi_edu_mid_school_val4.Text) Then mid_input = CDbl(chi_edu_mid_school_val4.Text)
+
         If edu_money.Rows.Count > 0 Then
         Else
             Exit Sub
@@ -225,10 +231,10 @@ Partial Public Class Form1
             '今回の年度を入れる
             If child_edu_tbl_up(0).sch_status_grade = 1 Then
                 sum_grade = edu_money(0).first_year_money + edu_money(0).next_year_money * (edu_money(0).school_age - 1)
-                mid_school_val_x = Math.Ceiling(chi_edu_mid_school_val4.Text * edu_money(0).first_year_money / sum_grade)
-                mid_school_val_y = Math.Ceiling(chi_edu_mid_school_val4.Text * edu_money(0).next_year_money / sum_grade)
+                mid_school_val_x = Math.Ceiling(mid_input * edu_money(0).first_year_money / sum_grade)
+                mid_school_val_y = Math.Ceiling(mid_input * edu_money(0).next_year_money / sum_grade)
             Else
-                mid_school_val_x = Math.Ceiling(chi_edu_mid_school_val4.Text / (edu_money(0).school_age - child_edu_tbl_up(0).sch_status_grade + 1))
+                mid_school_val_x = Math.Ceiling(mid_input / (edu_money(0).school_age - child_edu_tbl_up(0).sch_status_grade + 1))
                 mid_school_val_y = mid_school_val_x
             End If
 
@@ -240,8 +246,8 @@ Partial Public Class Form1
         Else
 
             sum_grade = edu_money(0).first_year_money + edu_money(0).next_year_money * (edu_money(0).school_age - 1)
-            mid_school_val_x = Math.Ceiling(chi_edu_mid_school_val4.Text * edu_money(0).first_year_money / sum_grade)
-            mid_school_val_y = Math.Ceiling(chi_edu_mid_school_val4.Text * edu_money(0).next_year_money / sum_grade)
+            mid_school_val_x = Math.Ceiling(mid_input * edu_money(0).first_year_money / sum_grade)
+            mid_school_val_y = Math.Ceiling(mid_input * edu_money(0).next_year_money / sum_grade)
         End If
 
         Dim bb, bc, bd, be, bf, bg, grade_up As Double
@@ -279,7 +285,7 @@ Partial Public Class Form1
             be = (1 + ed_per / 100) ^ grade_up * mid_school_val_y
         End If
 
-        If child_edu_tbl_up(0).sch_status_mno = "" Or child_edu_tbl_up(0).sch_status_mno = "小学校" Then
+        If child_edu_tbl_up(0).sch_status_mno <> "中学校" And child_edu_tbl_up(0).sch_status_mno <> "高校" And child_edu_tbl_up(0).sch_status_mno <> "大学" Then
             Dim childbir() As String
             Dim base, st As Double
             'nullチェック
