@@ -16,6 +16,8 @@ Partial Public Class Form1
         ' Commits the edited value to the data set and the database before any rows are read.
         Eme_chi_edu_tbl3_7BindingSource.EndEdit()
         TableAdapterManager.UpdateAll(Me.MoneyDataSet)
+        Dim input_val As Double
+        Double.TryParse(Me.maininc_chi_edu_mid_school_val7.Text, input_val)
 
         Dim eme_chi_edu_tbl3dt As moneyDataSet.eme_chi_edu_tbl3_7DataTable
         Dim fam_pat_tbldr As moneyDataSet.fam_pat_tblDataTable
@@ -57,7 +59,7 @@ Partial Public Class Form1
                     ' Past the first year, the entered total is spread evenly over the years left,
                     ' counting the current one. Example: 300000 with school_age 3 and grade 2
                     ' gives 2 years of 150000.
-                    all_pri_sch_exp = Math.Ceiling((CDbl(Me.maininc_chi_edu_mid_school_val7.Text)) / CDbl(edu_mstdt(0).school_age - eme_chi_edu_tbl3dt(0).sch_status_grade + 1))
+                    all_pri_sch_exp = Math.Ceiling(input_val / CDbl(edu_mstdt(0).school_age - eme_chi_edu_tbl3dt(0).sch_status_grade + 1))
                     next_pri_sch_exp = all_pri_sch_exp
                 Else
                     ' The first year weighs first_year_money and each later year next_year_money.
@@ -66,8 +68,8 @@ Partial Public Class Form1
                     ' share is rounded up, so the yearly amounts can add up to slightly more than
                     ' the entered total.
                     val_arr = CDbl(edu_mstdt(0).first_year_money + edu_mstdt(0).next_year_money * (edu_mstdt(0).school_age - 1))
-                    all_pri_sch_exp = Math.Ceiling(CDbl(Me.maininc_chi_edu_mid_school_val7.Text) * CDbl(edu_mstdt(0).first_year_money) / val_arr)
-                    next_pri_sch_exp = Math.Ceiling(CDbl(Me.maininc_chi_edu_mid_school_val7.Text) * CDbl(edu_mstdt(0).next_year_money) / val_arr)
+                    all_pri_sch_exp = Math.Ceiling(input_val * CDbl(edu_mstdt(0).first_year_money) / val_arr)
+                    next_pri_sch_exp = Math.Ceiling(input_val * CDbl(edu_mstdt(0).next_year_money) / val_arr)
                 End If
             ElseIf eme_chi_edu_tbl3dt(0).sch_status_mno = "大学" Or eme_chi_edu_tbl3dt(0).sch_status_mno = "高校" Then
                 ' The child is already beyond middle school, so no middle-school cost remains.
@@ -76,8 +78,8 @@ Partial Public Class Form1
             Else
                 ' Not yet in middle school: the same weighted split as for a first-year pupil.
                 val_arr = CDbl(edu_mstdt(0).first_year_money + edu_mstdt(0).next_year_money * (edu_mstdt(0).school_age - 1))
-                all_pri_sch_exp = Math.Ceiling(CDbl(Me.maininc_chi_edu_mid_school_val7.Text) * CDbl(edu_mstdt(0).first_year_money) / val_arr)
-                next_pri_sch_exp = Math.Ceiling(CDbl(Me.maininc_chi_edu_mid_school_val7.Text) * CDbl(edu_mstdt(0).next_year_money) / val_arr)
+                all_pri_sch_exp = Math.Ceiling(input_val * CDbl(edu_mstdt(0).first_year_money) / val_arr)
+                next_pri_sch_exp = Math.Ceiling(input_val * CDbl(edu_mstdt(0).next_year_money) / val_arr)
             End If
 
             ' per_math is the number of years of education inflation applied to a year's amount.
@@ -230,6 +232,8 @@ Partial Public Class Form1
 
         Eme_chi_edu_tbl3_8BindingSource.EndEdit()
         TableAdapterManager.UpdateAll(Me.MoneyDataSet)
+        Dim input_val As Double
+        Double.TryParse(Me.maininc_chi_edu_mid_school_val8.Text, input_val)
 
         Dim eme_chi_edu_tbl3dt As moneyDataSet.eme_chi_edu_tbl3_8DataTable
         Dim fam_pat_tbldr As moneyDataSet.fam_pat_tblDataTable
@@ -262,20 +266,20 @@ Partial Public Class Form1
         If edu_mstdt.Rows.Count > 0 Then
             If eme_chi_edu_tbl3dt(0).sch_status_mno = "中学校" Then
                 If eme_chi_edu_tbl3dt(0).sch_status_grade <> 1 Then
-                    all_pri_sch_exp = Math.Ceiling((CDbl(Me.maininc_chi_edu_mid_school_val8.Text)) / CDbl(edu_mstdt(0).school_age - eme_chi_edu_tbl3dt(0).sch_status_grade + 1))
+                    all_pri_sch_exp = Math.Ceiling(input_val / CDbl(edu_mstdt(0).school_age - eme_chi_edu_tbl3dt(0).sch_status_grade + 1))
                     next_pri_sch_exp = all_pri_sch_exp
                 Else
                     val_arr = CDbl(edu_mstdt(0).first_year_money + edu_mstdt(0).next_year_money * (edu_mstdt(0).school_age - 1))
-                    all_pri_sch_exp = Math.Ceiling(CDbl(Me.maininc_chi_edu_mid_school_val8.Text) * CDbl(edu_mstdt(0).first_year_money) / val_arr)
-                    next_pri_sch_exp = Math.Ceiling(CDbl(Me.maininc_chi_edu_mid_school_val8.Text) * CDbl(edu_mstdt(0).next_year_money) / val_arr)
+                    all_pri_sch_exp = Math.Ceiling(input_val * CDbl(edu_mstdt(0).first_year_money) / val_arr)
+                    next_pri_sch_exp = Math.Ceiling(input_val * CDbl(edu_mstdt(0).next_year_money) / val_arr)
                 End If
             ElseIf eme_chi_edu_tbl3dt(0).sch_status_mno = "大学" Or eme_chi_edu_tbl3dt(0).sch_status_mno = "高校" Then
                 all_pri_sch_exp = 0
                 next_pri_sch_exp = all_pri_sch_exp
             Else
                 val_arr = CDbl(edu_mstdt(0).first_year_money + edu_mstdt(0).next_year_money * (edu_mstdt(0).school_age - 1))
-                all_pri_sch_exp = Math.Ceiling(CDbl(Me.maininc_chi_edu_mid_school_val8.Text) * CDbl(edu_mstdt(0).first_year_money) / val_arr)
-                next_pri_sch_exp = Math.Ceiling(CDbl(Me.maininc_chi_edu_mid_school_val8.Text) * CDbl(edu_mstdt(0).next_year_money) / val_arr)
+                all_pri_sch_exp = Math.Ceiling(input_val * CDbl(edu_mstdt(0).first_year_money) / val_arr)
+                next_pri_sch_exp = Math.Ceiling(input_val * CDbl(edu_mstdt(0).next_year_money) / val_arr)
             End If
 
             per_math = 0
