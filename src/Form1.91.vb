@@ -22,6 +22,9 @@ Partial Public Class Form1
 
         TableAdapterManager.UpdateAll(Me.MoneyDataSet)
 
+        Dim input_val As Double
+        Double.TryParse(maininc_chi_edu_high_school_val2.Text, input_val)
+
         ' Item(0) on this table and the ones below throws when the plan has no matching row, so
         ' all of them need at least one row.
         Dim edudata2 = Eme_chi_edu_tbl3_2TableAdapter.GetData(plan_sel_family_no.Text, sel_fami_pat_no.Text)
@@ -60,15 +63,13 @@ Partial Public Class Form1
                     ' 1,000,000, first year 450,000 and each later year 225,000. Ceiling rounds
                     ' up, so the years can add up to slightly more than the entry.
                     sum_val = (schooldata(0).first_year_money + schooldata(0).next_year_money * (schooldata(0).school_age - 1))
-                    ' The Text is converted to a number implicitly, so a non-numeric entry throws
-                    ' here.
-                    high_school_res1 = Ceiling(maininc_chi_edu_high_school_val2.Text * schooldata(0).first_year_money / sum_val)
-                    high_school_res2 = Ceiling(maininc_chi_edu_high_school_val2.Text * schooldata(0).next_year_money / sum_val)
+                    high_school_res1 = Ceiling(input_val * schooldata(0).first_year_money / sum_val)
+                    high_school_res2 = Ceiling(input_val * schooldata(0).next_year_money / sum_val)
                 Else
                     ' From grade 2 on, the entry is spread evenly over the years left. Example:
                     ' school_age 3, grade 2 gives 2 years, and 900,001 / 2 gives 450,001 after
                     ' Ceiling.
-                    high_school_res1 = Ceiling(maininc_chi_edu_high_school_val2.Text / (schooldata(0).school_age - edudata2.Item(0).sch_status_grade + 1))
+                    high_school_res1 = Ceiling(input_val / (schooldata(0).school_age - edudata2.Item(0).sch_status_grade + 1))
                     high_school_res2 = high_school_res1
                 End If
             ElseIf edudata2.Item(0).sch_status_mno = "大学" Then
@@ -76,8 +77,8 @@ Partial Public Class Form1
                 high_school_res2 = high_school_res1
             Else
                 sum_val = (schooldata(0).first_year_money + schooldata(0).next_year_money * (schooldata(0).school_age - 1))
-                high_school_res1 = Ceiling(maininc_chi_edu_high_school_val2.Text * schooldata(0).first_year_money / sum_val)
-                high_school_res2 = Ceiling(maininc_chi_edu_high_school_val2.Text * schooldata(0).next_year_money / sum_val)
+                high_school_res1 = Ceiling(input_val * schooldata(0).first_year_money / sum_val)
+                high_school_res2 = Ceiling(input_val * schooldata(0).next_year_money / sum_val)
             End If
 
 
@@ -197,6 +198,9 @@ Partial Public Class Form1
 
         TableAdapterManager.UpdateAll(Me.MoneyDataSet)
 
+        Dim input_val As Double
+        Double.TryParse(maininc_chi_edu_high_school_val3.Text, input_val)
+
         ' Item(0) on this table and the ones below throws when the plan has no matching row.
         Dim edudata2 = Eme_chi_edu_tbl3_3TableAdapter.GetData(plan_sel_family_no.Text, sel_fami_pat_no.Text)
         Dim fampatdata3 = Fam_pat_tblTableAdapter.GetDataBy1(plan_sel_family_no.Text, sel_fami_pat_no.Text)
@@ -227,11 +231,11 @@ Partial Public Class Form1
                     ' Same proportional split as above. Ceiling can make the years add up to
                     ' slightly more than the entry.
                     sum_val = (schooldata(0).first_year_money + schooldata(0).next_year_money * (schooldata(0).school_age - 1))
-                    high_school_res1 = Ceiling(maininc_chi_edu_high_school_val3.Text * schooldata(0).first_year_money / sum_val)
-                    high_school_res2 = Ceiling(maininc_chi_edu_high_school_val3.Text * schooldata(0).next_year_money / sum_val)
+                    high_school_res1 = Ceiling(input_val * schooldata(0).first_year_money / sum_val)
+                    high_school_res2 = Ceiling(input_val * schooldata(0).next_year_money / sum_val)
                 Else
                     ' Even split over school_age - grade + 1 remaining years.
-                    high_school_res1 = Ceiling(maininc_chi_edu_high_school_val3.Text / (schooldata(0).school_age - edudata2.Item(0).sch_status_grade + 1))
+                    high_school_res1 = Ceiling(input_val / (schooldata(0).school_age - edudata2.Item(0).sch_status_grade + 1))
                     high_school_res2 = high_school_res1
                 End If
             ElseIf edudata2.Item(0).sch_status_mno = "大学" Then
@@ -239,8 +243,8 @@ Partial Public Class Form1
                 high_school_res2 = high_school_res1
             Else
                 sum_val = (schooldata(0).first_year_money + schooldata(0).next_year_money * (schooldata(0).school_age - 1))
-                high_school_res1 = Ceiling(maininc_chi_edu_high_school_val3.Text * schooldata(0).first_year_money / sum_val)
-                high_school_res2 = Ceiling(maininc_chi_edu_high_school_val3.Text * schooldata(0).next_year_money / sum_val)
+                high_school_res1 = Ceiling(input_val * schooldata(0).first_year_money / sum_val)
+                high_school_res2 = Ceiling(input_val * schooldata(0).next_year_money / sum_val)
             End If
 
 
