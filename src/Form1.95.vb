@@ -13,6 +13,8 @@ Partial Public Class Form1
         ' just entered.
         Eme_chi_edu_tbl3_2BindingSource.EndEdit()
         TableAdapterManager.UpdateAll(Me.MoneyDataSet)
+        Dim input_val As Double
+        Double.TryParse(maininc_chi_edu_college_school_val2.Text, input_val)
         Dim fam_pat_data As MONEY_BALANCE_PLANNING.moneyDataSet.eme_chi_edu_tbl3_2DataTable
         ' Item(0) is read throughout, so at least one row must exist for the selected family and
         ' pattern, or the handler throws.
@@ -63,7 +65,7 @@ Partial Public Class Form1
                         ' current one. Example: a total of 1,000,000 with school_age 4 and grade 3
                         ' gives 2 years of 500,000. When grade exceeds school_age, both values
                         ' stay 0.
-                        uni_school_first_year_val = Math.Ceiling(maininc_chi_edu_college_school_val2.Text / (edu_mst(0).school_age - fam_pat_data.Item(0).sch_status_grade + 1))
+                        uni_school_first_year_val = Math.Ceiling(input_val / (edu_mst(0).school_age - fam_pat_data.Item(0).sch_status_grade + 1))
                         uni_school_next_year_val = uni_school_first_year_val
                     End If
                 Else
@@ -74,26 +76,25 @@ Partial Public Class Form1
                         ' becomes 1,200,000 for the first year and 1,000,000 for each later year.
                         all = edu_mst(0).first_year_money + edu_mst(0).send_money + (edu_mst(0).next_year_money + edu_mst(0).send_money) * (edu_mst(0).school_age - 1)
                         ' Ceiling rounds each share up, so the yearly amounts can add up to
-                        ' slightly more than the entered total. The text box value is converted
-                        ' implicitly, so non-numeric input throws here.
-                        uni_school_first_year_val = Math.Ceiling(maininc_chi_edu_college_school_val2.Text * (edu_mst(0).first_year_money + edu_mst(0).send_money) / all)
-                        uni_school_next_year_val = Math.Ceiling(maininc_chi_edu_college_school_val2.Text * (edu_mst(0).next_year_money + edu_mst(0).send_money) / all)
+                        ' slightly more than the entered total.
+                        uni_school_first_year_val = Math.Ceiling(input_val * (edu_mst(0).first_year_money + edu_mst(0).send_money) / all)
+                        uni_school_next_year_val = Math.Ceiling(input_val * (edu_mst(0).next_year_money + edu_mst(0).send_money) / all)
                     Else
                         all = edu_mst(0).first_year_money + edu_mst(0).next_year_money * (edu_mst(0).school_age - 1)
-                        uni_school_first_year_val = Math.Ceiling(maininc_chi_edu_college_school_val2.Text * edu_mst(0).first_year_money / all)
-                        uni_school_next_year_val = Math.Ceiling(maininc_chi_edu_college_school_val2.Text * edu_mst(0).next_year_money / all)
+                        uni_school_first_year_val = Math.Ceiling(input_val * edu_mst(0).first_year_money / all)
+                        uni_school_next_year_val = Math.Ceiling(input_val * edu_mst(0).next_year_money / all)
                     End If
                 End If
             Else
                 ' A child not yet at university is split the same way as a first-year student.
                 If fam_pat_data.Item(0).area_mno = "仕送り" Then
                     all = edu_mst(0).first_year_money + edu_mst(0).send_money + (edu_mst(0).next_year_money + edu_mst(0).send_money) * (edu_mst(0).school_age - 1)
-                    uni_school_first_year_val = Math.Ceiling(maininc_chi_edu_college_school_val2.Text * (edu_mst(0).first_year_money + edu_mst(0).send_money) / all)
-                    uni_school_next_year_val = Math.Ceiling(maininc_chi_edu_college_school_val2.Text * (edu_mst(0).next_year_money + edu_mst(0).send_money) / all)
+                    uni_school_first_year_val = Math.Ceiling(input_val * (edu_mst(0).first_year_money + edu_mst(0).send_money) / all)
+                    uni_school_next_year_val = Math.Ceiling(input_val * (edu_mst(0).next_year_money + edu_mst(0).send_money) / all)
                 Else
                     all = edu_mst(0).first_year_money + edu_mst(0).next_year_money * (edu_mst(0).school_age - 1)
-                    uni_school_first_year_val = Math.Ceiling(maininc_chi_edu_college_school_val2.Text * edu_mst(0).first_year_money / all)
-                    uni_school_next_year_val = Math.Ceiling(maininc_chi_edu_college_school_val2.Text * edu_mst(0).next_year_money / all)
+                    uni_school_first_year_val = Math.Ceiling(input_val * edu_mst(0).first_year_money / all)
+                    uni_school_next_year_val = Math.Ceiling(input_val * edu_mst(0).next_year_money / all)
                 End If
             End If
 
