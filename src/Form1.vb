@@ -54,6 +54,8 @@ Partial Public Class Form1
 
         Dim x As Integer
         Dim limit_grade As Double
+        Dim high_amount As Double
+        Double.TryParse(chi_edu_high_school_val1.Text, high_amount)
         If edu_mst_tbl1.Rows.Count > 0 Then
 
             If CType(cep_tbl.Rows(0), moneyDataSet.child_edu_tbl1Row).sch_status_mno = "高校" Then
@@ -61,15 +63,15 @@ Partial Public Class Form1
                     ' Child already past the first high-school year: the amount is split evenly
                     ' over the remaining years, rounded up. Example: school_age 3, grade 2, 100001
                     ' gives 50001 per year.
-                    high_v1 = Math.Ceiling(chi_edu_high_school_val1.Text / (edu_mst_tbl1(0).school_age - CType(cep_tbl.Rows(0), moneyDataSet.child_edu_tbl1Row).sch_status_grade + 1))
+                    high_v1 = Math.Ceiling(high_amount / (edu_mst_tbl1(0).school_age - CType(cep_tbl.Rows(0), moneyDataSet.child_edu_tbl1Row).sch_status_grade + 1))
                     high_v2 = high_v1
                 Else
                     ' Split weighted by first-year and later-year costs. Example: 300, 200,
                     ' school_age 3 give total 700, so 700000 becomes 300000 and 200000 per year.
                     ' Rounding up can make the parts sum slightly above the entered amount.
                     total = edu_mst_tbl1(0).first_year_money + (edu_mst_tbl1(0).next_year_money * (edu_mst_tbl1(0).school_age - 1))
-                    high_v1 = Math.Ceiling(chi_edu_high_school_val1.Text * edu_mst_tbl1(0).first_year_money / total)
-                    high_v2 = Math.Ceiling(chi_edu_high_school_val1.Text * edu_mst_tbl1(0).next_year_money / total)
+                    high_v1 = Math.Ceiling(high_amount * edu_mst_tbl1(0).first_year_money / total)
+                    high_v2 = Math.Ceiling(high_amount * edu_mst_tbl1(0).next_year_money / total)
 
                 End If
             ElseIf CType(cep_tbl.Rows(0), moneyDataSet.child_edu_tbl1Row).sch_status_mno = "大学" Then
@@ -78,8 +80,8 @@ Partial Public Class Form1
 
             Else
                 total = edu_mst_tbl1(0).first_year_money + (edu_mst_tbl1(0).next_year_money * (edu_mst_tbl1(0).school_age - 1))
-                high_v1 = Math.Ceiling(chi_edu_high_school_val1.Text * edu_mst_tbl1(0).first_year_money / total)
-                high_v2 = Math.Ceiling(chi_edu_high_school_val1.Text * edu_mst_tbl1(0).next_year_money / total)
+                high_v1 = Math.Ceiling(high_amount * edu_mst_tbl1(0).first_year_money / total)
+                high_v2 = Math.Ceiling(high_amount * edu_mst_tbl1(0).next_year_money / total)
             End If
 
             ' up_year counts years from now. The current year gets factor 1, and each later school
