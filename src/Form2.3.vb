@@ -58,7 +58,7 @@ Partial Public Class Form2
         If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
             ' Always False, so dataReads never runs its single-family mode.
             single_flag = False 'DB構造が大きく変更になるため、このオプションは排除。
-            Dim ePath As String = OpenFileDialog1.FileName.ToString.Replace("opd", "enc")
+            Dim ePath As String = System.IO.Path.ChangeExtension(OpenFileDialog1.FileName.ToString, ".enc")
             ' The decrypted copy goes to the .enc path, and dataReads loads from that path.
             obj.DecryptFile(OpenFileDialog1.FileName.ToString, ePath, "YOUR_PASSWORD")
             obj.dataReads(ePath, single_flag, plan_sel_family_no.Text)
@@ -88,6 +88,7 @@ Partial Public Class Form2
             Fam_pat_tbl5TableAdapter.Fill(Me.MoneyDataSet.fam_pat_tbl5, New System.Nullable(Of Integer)(CType(plan_sel_family_no.Text, Integer)))
 
         End If
+        conn.Dispose()
 
     End Sub
 
