@@ -27,10 +27,11 @@ Partial Public Class Form21
             If Not Fam_pat_stru_Data(0).IsageNull Then
                 my_f_no = Fam_pat_stru_Data(0).age
             Else
-                ' A null age starts the columns at age 1. With no structure row at all, my_f_no
-                ' stays 0 and the columns start at age 0.
+                ' A null age starts the columns at age 1, as does a plan with no structure row.
                 my_f_no = 1
             End If
+        Else
+            my_f_no = 1
         End If
         Dim startRow, finRow As Integer
         ' Columns run from the starting age to 100 inclusive. Column index is age − startRow,
@@ -51,7 +52,7 @@ Partial Public Class Form21
         Next
         ' Rows are addressed by fixed index from here on: 0–7 income items, 8 total income, 9–19
         ' costs, 20 total cost, 21 surplus, 22–26 savings accounts.
-        Me.dg_f.Rows.Add(26)
+        Me.dg_f.Rows.Add(27)
 
         '科目毎に列メジャー行の設定
         For i = startRow To finRow Step 1
