@@ -46,9 +46,9 @@ Partial Public Class Form21
                 last_year = Form1.family_age_status_r("本人", 100)
                 Dim flg As Integer  'dgview座標取得
                 Dim fam_str_table As fam_stru_tblDataTable
-                Dim start_age As Integer
+                Dim start_age As Integer = 1
                 fam_str_table = Fam_stru_tblTableAdapter.GetData(family_no_text.Text, fami_pat_no_text.Text)
-                ' If fam_stru_tbl has no rows, start_age stays 0. If age is null, it is 1.
+                ' If fam_stru_tbl has no rows, or age is null, start_age is 1.
                 If fam_str_table.Rows.Count > 0 Then
                     If fam_str_table(0).IsageNull = False Then
                         start_age = fam_str_table(0).age
