@@ -67,11 +67,11 @@ Partial Public Class Form21
         base_year = v(0)
         last_year = Form1.family_age_status_r("本人", 100)
 
-        Dim main_age As Integer
+        Dim main_age As Integer = 1
 
         Dim sel_fam_stru_data As moneyDataSet.fam_stru_tblDataTable = Fam_stru_tblTableAdapter.GetData(family_no_text.Text, fami_pat_no_text.Text)
 
-        ' With no structure row, main_age stays 0; with a row but no age, it becomes 1. All age
+        ' With no structure row, or a row but no age, main_age is 1. All age
         ' offsets below are measured from this value.
         If (sel_fam_stru_data.Rows.Count > 0) Then
 
