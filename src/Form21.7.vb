@@ -14,8 +14,8 @@ Partial Public Class Form21
         Dim yyyy_mm_dd() As String = Split(fam_instru_tbl(0).base_date, "/")
 
         Dim fam_stru_tbl As moneyDataSet.fam_stru_tblDataTable = Me.Fam_stru_tblTableAdapter.GetData(CType(Me.family_no_text.Text, Global.System.Nullable(Of Integer)), CType(Me.fami_pat_no_text.Text, Global.System.Nullable(Of Integer)))
-        Dim now_age As Integer
-        ' A null age falls back to 1. With no fam_stru_tbl row, now_age stays 0.
+        Dim now_age As Integer = 1
+        ' A null age, or no fam_stru_tbl row, falls back to 1.
         If fam_stru_tbl.Rows.Count > 0 Then
             If fam_stru_tbl(0).IsageNull = False Then
                 now_age = fam_stru_tbl(0).age
