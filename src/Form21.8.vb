@@ -19,8 +19,8 @@ Partial Public Class Form21
         End If
 
         '正規表現チェック(半角数字のみ)
-        Dim r As New System.Text.RegularExpressions.Regex("^[-0-9]+$")
-        ' Minus signs may appear anywhere, so "1-2" also passes.
+        Dim r As New System.Text.RegularExpressions.Regex("^-?[0-9]+$")
+        ' Only one leading minus sign is allowed before the digits.
         If r.IsMatch(Me.cash_val_text.Text) = True Then
         Else
             MsgBox("小数点なしの数値しか入力できません")
