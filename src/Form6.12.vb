@@ -31,26 +31,25 @@ Partial Public Class Form6
         Dim fsc As moneyDataSet.fam_stru_tblDataTable = Me.Fam_stru_tblTableAdapter.GetDataBy1(CInt(family_no_text.Text), CInt(fami_pat_no_text.Text), ch(0).child_edu_fs_no)
         Dim totals As Double = 0
         If ch(0).preuni1_val <> 0 Then totals += 1
-        If ch(0).preuni2_val <> 0 Then totals += 2
-        If ch(0).preuni3_val <> 0 Then totals += 3
-        If ch(0).preuni4_val <> 0 Then totals += 4
-        If ch(0).preuni5_val <> 0 Then totals += 5
-        If ch(0).preuni6_val <> 0 Then totals += 6
+        If ch(0).preuni2_val <> 0 Then totals += 1
+        If ch(0).preuni3_val <> 0 Then totals += 1
+        If ch(0).preuni4_val <> 0 Then totals += 1
+        If ch(0).preuni5_val <> 0 Then totals += 1
+        If ch(0).preuni6_val <> 0 Then totals += 1
 
-        ' CInt throws on empty or non-numeric text.
-        Dim base_val As Integer = CInt(uni1_val_text.Text)
+        Dim base_val As Integer = box_val(uni1_val_text)
         Dim val As Integer
-        ' Each non-zero preuni field adds its own index, so preuni1 and preuni2 both set give
-        ' totals 3. With age 10 and totals 0, pow is 23 + 0 - 10 - 6 = 7.
+        ' Each non-zero preuni field adds one year, so preuni1 and preuni2 both set give
+        ' totals 2. With age 10 and totals 0, pow is 23 + 0 - 10 - 6 = 7.
         Dim pow As Integer = 23 + totals - fsc(0).age - 6
         ' The Decimal is raised as a Double, and storing it in an Integer rounds it. With a 2
         ' percent rate and base 1000000, 1.02^7 is about 1.1487, so val is 1148686.
         val = (((1 + (up_per_pri / 100)) ^ pow) * base_val)
         Me.Child_edu_tblTableAdapter.uni1_upval_up(val, CInt(family_no_text.Text), CInt(fami_pat_no_text.Text), ch(0).child_edu_no)
 
-        ' All six university boxes must hold numbers, including the ones not edited, or CInt
-        ' throws.
-        uni_all_val.Text = CInt(uni1_val_text.Text) + CInt(uni2_val_text.Text) + CInt(uni3_val_text.Text) + CInt(uni4_val_text.Text) + CInt(uni5_val_text.Text) + CInt(uni6_val_text.Text)
+        ' All six university boxes must hold numbers or be empty (counted as 0), including the
+        ' ones not edited, or CInt throws.
+        uni_all_val.Text = box_val(uni1_val_text) + box_val(uni2_val_text) + box_val(uni3_val_text) + box_val(uni4_val_text) + box_val(uni5_val_text) + box_val(uni6_val_text)
         Me.Child_edu_tblTableAdapter.univ_school_val_up(CInt(uni_all_val.Text), CInt(family_no_text.Text), CInt(fami_pat_no_text.Text), ch(0).child_edu_no)
 
         Dim all_val As Integer
@@ -138,22 +137,22 @@ Partial Public Class Form6
         Dim fsc As moneyDataSet.fam_stru_tblDataTable = Me.Fam_stru_tblTableAdapter.GetDataBy1(CInt(family_no_text.Text), CInt(fami_pat_no_text.Text), ch(0).child_edu_fs_no)
         Dim totals As Double = 0
         If ch(0).preuni1_val <> 0 Then totals += 1
-        If ch(0).preuni2_val <> 0 Then totals += 2
-        If ch(0).preuni3_val <> 0 Then totals += 3
-        If ch(0).preuni4_val <> 0 Then totals += 4
-        If ch(0).preuni5_val <> 0 Then totals += 5
-        If ch(0).preuni6_val <> 0 Then totals += 6
+        If ch(0).preuni2_val <> 0 Then totals += 1
+        If ch(0).preuni3_val <> 0 Then totals += 1
+        If ch(0).preuni4_val <> 0 Then totals += 1
+        If ch(0).preuni5_val <> 0 Then totals += 1
+        If ch(0).preuni6_val <> 0 Then totals += 1
 
-        ' CInt throws on empty or non-numeric text.
-        Dim base_val As Integer = CInt(uni2_val_text.Text)
+        Dim base_val As Integer = box_val(uni2_val_text)
         Dim val As Integer
         ' With a 2 percent rate and base 1000000, 1.02^8 is about 1.1717, so val is 1171659.
         Dim pow As Integer = 23 + totals - fsc(0).age - 5
         val = (((1 + (up_per_pri / 100)) ^ pow) * base_val)
         Me.Child_edu_tblTableAdapter.uni2_upval_up(val, CInt(family_no_text.Text), CInt(fami_pat_no_text.Text), ch(0).child_edu_no)
 
-        ' Every one of the six boxes must parse as a number, not just this one.
-        uni_all_val.Text = CInt(uni1_val_text.Text) + CInt(uni2_val_text.Text) + CInt(uni3_val_text.Text) + CInt(uni4_val_text.Text) + CInt(uni5_val_text.Text) + CInt(uni6_val_text.Text)
+        ' Every one of the six boxes, not just this one, must be empty (counted as 0) or parse as
+        ' a number.
+        uni_all_val.Text = box_val(uni1_val_text) + box_val(uni2_val_text) + box_val(uni3_val_text) + box_val(uni4_val_text) + box_val(uni5_val_text) + box_val(uni6_val_text)
         Me.Child_edu_tblTableAdapter.univ_school_val_up(CInt(uni_all_val.Text), CInt(family_no_text.Text), CInt(fami_pat_no_text.Text), ch(0).child_edu_no)
 
         Dim all_val As Integer
@@ -218,6 +217,11 @@ Partial Public Class Form6
 
 
     End Sub
+
+    Private Function box_val(ByVal box As System.Windows.Forms.TextBox) As Integer
+        If box.Text.Trim() = "" Then Return 0
+        Return CInt(box.Text)
+    End Function
 
 
 End Class
