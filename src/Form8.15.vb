@@ -24,9 +24,10 @@ Partial Public Class Form8
         Dim up_per As Decimal = increase_budget_pay_tbldtas(0).education_up_per
 
         Dim fam_stru_tble_data As moneyDataSet.fam_stru_tblDataTable = Fam_stru_tblTableAdapter.GetDataBy1(family_no_text.Text, fami_pat_no_text.Text, eme_chi_edu_tbl_datas(0).child_edu_fs_no)
-        ' The text is converted implicitly. Empty or non-numeric text throws InvalidCastException
-        ' before anything below is saved.
-        Dim varmid3 As Integer = mid3_val_text.Text
+        ' An empty box counts as 0.
+        Dim mid3_num As Double
+        Double.TryParse(mid3_val_text.Text, mid3_num)
+        Dim varmid3 As Integer = mid3_num
         Dim upval_mid3 As Integer
         ' Years until the third year, for example age 10 gives 15 - 10 - 1 = 4. Age 14 gives 0,
         ' which leaves the cost unchanged.
@@ -38,9 +39,9 @@ Partial Public Class Form8
 
         Eme_chi_edu_tblTableAdapter.mid3_upval_up(upval_mid3, family_no_text.Text, fami_pat_no_text.Text, eme_chi_edu_tbl_datas(0).emergency_pat_no, eme_chi_edu_tbl_datas(0).child_edu_no)
 
-        ' This sums the raw entries from the three text boxes, not the projected values. Each box
-        ' must hold a whole number.
-        mid_all_val.Text = CInt(mid1_val_text.Text) + CInt(mid2_val_text.Text) + CInt(mid3_val_text.Text)
+        ' This sums the raw entries from the three text boxes, not the projected values. The other
+        ' two boxes must hold a number.
+        mid_all_val.Text = CInt(mid1_val_text.Text) + CInt(mid2_val_text.Text) + varmid3
         Eme_chi_edu_tblTableAdapter.mid_school_val_up(mid_all_val.Text, family_no_text.Text, fami_pat_no_text.Text, eme_chi_edu_tbl_datas(0).emergency_pat_no, eme_chi_edu_tbl_datas(0).child_edu_no)
 
         Dim all_val As Integer
