@@ -34,9 +34,10 @@ Partial Public Class Form8
         Dim CalData2 As moneyDataSet.fam_stru_tblDataTable
         CalData2 = Me.Fam_stru_tblTableAdapter.GetDataBy1(family_no_text.Text, fami_pat_no_text.Text, (CalData(0).child_edu_fs_no))
 
-        ' The text must convert to a whole number. Non-numeric text throws an
-        ' InvalidCastException.
-        Dim byval0 As Integer = high3_val_text.Text
+        ' An empty box counts as 0.
+        Dim high3_num As Double
+        Double.TryParse(high3_val_text.Text, high3_num)
+        Dim byval0 As Integer = high3_num
 
 
         Dim high3_upval As Integer
@@ -53,7 +54,7 @@ Partial Public Class Form8
 
         Me.Eme_chi_edu_tblTableAdapter.high3_upval_up(high3_upval, family_no_text.Text, fami_pat_no_text.Text, CalData(0).emergency_pat_no, CalData(0).child_edu_no)
         ' This total adds the three entered yearly values, not the inflated ones.
-        high_all_val.Text = CInt(high1_val_text.Text) + CInt(high2_val_text.Text) + CInt(high3_val_text.Text)
+        high_all_val.Text = CInt(high1_val_text.Text) + CInt(high2_val_text.Text) + byval0
         Me.Eme_chi_edu_tblTableAdapter.high_school_val_up(high_all_val.Text, family_no_text.Text, fami_pat_no_text.Text, CalData(0).emergency_pat_no, CalData(0).child_edu_no)
 
 
