@@ -46,24 +46,24 @@ Partial Public Class Form8
         aim24 = 0
         uni_start_year = 0
         If eme_chi_edutbl.Item(0).preuni1_val <> 0 Then
-            ' Each nonzero pre-university year adds its own index, not 1; the "+ +" is a unary
-            ' plus. With only preuni1 and preuni2 set the result is 3.
-            uni_start_year = uni_start_year + +1
+            ' Each nonzero pre-university year adds 1. With only preuni1 and preuni2 set the
+            ' result is 2.
+            uni_start_year = uni_start_year + 1
         End If
         If eme_chi_edutbl.Item(0).preuni2_val <> 0 Then
-            uni_start_year = uni_start_year + +2
+            uni_start_year = uni_start_year + 1
         End If
         If eme_chi_edutbl.Item(0).preuni3_val <> 0 Then
-            uni_start_year = uni_start_year + +3
+            uni_start_year = uni_start_year + 1
         End If
         If eme_chi_edutbl.Item(0).preuni4_val <> 0 Then
-            uni_start_year = uni_start_year + +4
+            uni_start_year = uni_start_year + 1
         End If
         If eme_chi_edutbl.Item(0).preuni5_val <> 0 Then
-            uni_start_year = uni_start_year + +5
+            uni_start_year = uni_start_year + 1
         End If
         If eme_chi_edutbl.Item(0).preuni6_val <> 0 Then
-            uni_start_year = uni_start_year + +6
+            uni_start_year = uni_start_year + 1
         End If
         ' Sixteen plus seven, plus the pre-university offset, gives the target count that aim24 is
         ' measured against.
