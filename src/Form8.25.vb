@@ -26,26 +26,26 @@ Partial Public Class Form8
 
         Dim dt_fam_stru = Fam_stru_tblTableAdapter.GetDataBy1(family_no_text.Text, fami_pat_no_text.Text, edu(0).child_edu_fs_no)
 
-        ' Each nonzero pre-university slot adds its own slot number, not 1. For example, slots 1
-        ' and 3 give yo = 4.
+        ' Each nonzero pre-university slot adds 1, so yo counts the filled slots. For example, slots 1
+        ' and 3 give yo = 2.
         Dim yo As Double = 0
         If edu(0).preuni1_val <> 0 Then
             yo = yo + 1
         End If
         If edu(0).preuni2_val <> 0 Then
-            yo = yo + 2
+            yo = yo + 1
         End If
         If edu(0).preuni3_val <> 0 Then
-            yo = yo + 3
+            yo = yo + 1
         End If
         If edu(0).preuni4_val <> 0 Then
-            yo = yo + 4
+            yo = yo + 1
         End If
         If edu(0).preuni5_val <> 0 Then
-            yo = yo + 5
+            yo = yo + 1
         End If
         If edu(0).preuni6_val <> 0 Then
-            yo = yo + 6
+            yo = yo + 1
         End If
 
         ' The conversion from the box's text is implicit, so empty or non-numeric text throws
