@@ -28,14 +28,14 @@ Partial Public Class Form8
 
         fam_stru_tblTable = Fam_stru_tblTableAdapter.GetDataBy1(CInt(family_no_text.Text), CInt(fami_pat_no_text.Text), eme_chi_edu_tblTable(0).child_edu_fs_no)
         Dim po As Double = 0
-        ' Each filled pre-university year adds its own year number, not 1. With years 1 and 3
-        ' filled, po is 4. With all six filled, it is 21.
+        ' Each filled pre-university year adds 1. With years 1 and 3
+        ' filled, po is 2. With all six filled, it is 6.
         If eme_chi_edu_tblTable(0).preuni1_val <> 0 Then po = po + 1
-        If eme_chi_edu_tblTable(0).preuni2_val <> 0 Then po = po + 2
-        If eme_chi_edu_tblTable(0).preuni3_val <> 0 Then po = po + 3
-        If eme_chi_edu_tblTable(0).preuni4_val <> 0 Then po = po + 4
-        If eme_chi_edu_tblTable(0).preuni5_val <> 0 Then po = po + 5
-        If eme_chi_edu_tblTable(0).preuni6_val <> 0 Then po = po + 6
+        If eme_chi_edu_tblTable(0).preuni2_val <> 0 Then po = po + 1
+        If eme_chi_edu_tblTable(0).preuni3_val <> 0 Then po = po + 1
+        If eme_chi_edu_tblTable(0).preuni4_val <> 0 Then po = po + 1
+        If eme_chi_edu_tblTable(0).preuni5_val <> 0 Then po = po + 1
+        If eme_chi_edu_tblTable(0).preuni6_val <> 0 Then po = po + 1
         ' CInt throws on an empty or non-numeric box.
         Dim u4 As Integer = CInt(uni4_val_text.Text)
         Dim yea As Integer
