@@ -41,25 +41,25 @@ Partial Public Class Form8
         ' through child_edu_fs_no.
         Dim famstru_dt = Fam_stru_tblTableAdapter.GetDataBy1(family_no_text.Text, fami_pat_no_text.Text, emechiedutbl_dt(0).child_edu_fs_no)
         Dim edu_no As Double = 0.0
-        ' Each non-zero preuni value adds its own position, so edu_no is a sum of positions, not a
-        ' count: with preuni1 and preuni3 set it is 4, and with all six set it is 21.
+        ' Each non-zero preuni value adds one, so edu_no is a count of extra years: with preuni1
+        ' and preuni3 set it is 2, and with all six set it is 6.
         If emechiedutbl_dt(0).preuni1_val <> 0 Then
             edu_no = edu_no + 1
         End If
         If emechiedutbl_dt(0).preuni2_val <> 0 Then
-            edu_no = edu_no + 2
+            edu_no = edu_no + 1
         End If
         If emechiedutbl_dt(0).preuni3_val <> 0 Then
-            edu_no = edu_no + 3
+            edu_no = edu_no + 1
         End If
         If emechiedutbl_dt(0).preuni4_val <> 0 Then
-            edu_no = edu_no + 4
+            edu_no = edu_no + 1
         End If
         If emechiedutbl_dt(0).preuni5_val <> 0 Then
-            edu_no = edu_no + 5
+            edu_no = edu_no + 1
         End If
         If emechiedutbl_dt(0).preuni6_val <> 0 Then
-            edu_no = edu_no + 6
+            edu_no = edu_no + 1
         End If
         Dim uni6_val As Integer = 0
         ' Implicit conversion from text: an empty or non-numeric entry throws
