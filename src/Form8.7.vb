@@ -45,8 +45,8 @@ Partial Public Class Form8
         fam_stru_tbl = Fam_stru_tblTableAdapter.GetDataBy1(family_no_text.Text, fami_pat_no_text.Text, eme_chi_edu_tbl.Item(0).child_edu_fs_no)
 
         Dim ele1_val As Integer
-        ' The text is converted implicitly. Non-numeric or empty text throws InvalidCastException.
-        ele1_val = ele1_val_text.Text
+        ' An empty box counts as 0. Other non-numeric text throws InvalidCastException.
+        ele1_val = box_val(ele1_val_text.Text)
         Dim ele1_upval As Integer
 
 
@@ -63,9 +63,9 @@ Partial Public Class Form8
         Eme_chi_edu_tblTableAdapter.ele1_upval_up(ele1_upval, (CInt(family_no_text.Text)), (CInt(fami_pat_no_text.Text)), (CInt(eme_chi_edu_tbl.Item(0).emergency_pat_no)), (CInt(eme_chi_edu_tbl.Item(0).child_edu_no)))
 
 
-        ' All six boxes must hold whole numbers, or the conversion throws. The sum is shown in the
+        ' Each of the six boxes must be empty or hold a whole number, or the conversion throws. The sum is shown in the
         ' label and then read back from it for saving.
-        ele_all_val.Text = CInt(ele1_val_text.Text) + CInt(ele2_val_text.Text) + CInt(ele3_val_text.Text) + CInt(ele4_val_text.Text) + CInt(ele5_val_text.Text) + CInt(ele6_val_text.Text)
+        ele_all_val.Text = box_val(ele1_val_text.Text) + box_val(ele2_val_text.Text) + box_val(ele3_val_text.Text) + box_val(ele4_val_text.Text) + box_val(ele5_val_text.Text) + box_val(ele6_val_text.Text)
         Eme_chi_edu_tblTableAdapter.ele_school_val_up((CInt(ele_all_val.Text)), (CInt(family_no_text.Text)), (CInt(fami_pat_no_text.Text)), (CInt(eme_chi_edu_tbl.Item(0).emergency_pat_no)), (CInt(eme_chi_edu_tbl.Item(0).child_edu_no)))
 
 
@@ -157,4 +157,11 @@ Partial Public Class Form8
 
         End If
     End Sub
+
+    Private Function box_val(ByVal t As String) As Integer
+        If t Is Nothing OrElse t.Trim() = "" Then
+            Return 0
+        End If
+        Return CInt(t)
+    End Function
 End Class
