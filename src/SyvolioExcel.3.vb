@@ -923,11 +923,12 @@ Partial Public Class SyvolioExcel
         Dim house_ix As Integer = 0
         ' house_loan and house_oth collect each house's yearly loan and other costs. A non-zero
         ' down_payment is added to the loan part and property_tax to the other part. A null or
-        ' zero down_payment adds neither. house_ix is set to rh after each matching year row and
+        ' zero down_payment adds neither. house_ix is set to rh at each matching year row and
         ' bounds the later loops.
         For rh As Integer = 0 To Eme_house_tbl.Rows.Count - 1
             For rj As Integer = 0 To Eme_house_yr.Rows.Count - 1
                 If Eme_house_tbl(rh).house_no = Eme_house_yr(rj).house_no Then
+                    house_ix = rh
                     yy2 = CInt(Eme_house_yr(rj).year - St_age)
                     If Not Eme_house_yr(rj).Isdown_paymentNull Then
                         If Eme_house_yr(rj).down_payment = 0 Then
@@ -1522,10 +1523,13 @@ Partial Public Class SyvolioExcel
 
         Dim dep4_total As Double
         Dim dep4_kei(99) As Double
+        dep4_total = dep4_to(0) + dep4_from(0)
+        dep4_kei(0) = dep4_total
+        xlSheet.Cells(55, 6) = Math.Round(dep4_kei(0), 0, MidpointRounding.AwayFromZero)
         ' The dep3 balance does not grow. Instead, the interest on the previous total goes to row
         ' 55 as a running total, together with the "④" transfers. Example: a total of 2000 at rate
-        ' 1 adds 20 to row 55, while row 54 stays at 2000 plus transfers. Row 55 is always 0 in
-        ' year 0.
+        ' 1 adds 20 to row 55, while row 54 stays at 2000 plus transfers. Row 55 holds only the
+        ' "④" transfers in year 0.
         For age_d As Double = St_age + 1 To Fin_age
             yyL = CInt(age_d - St_age)
             yy2 = yyL - 1
