@@ -1143,7 +1143,7 @@ Partial Public Class SyvolioExcel
 
     Dim num_cho_sum As Integer
     num_cho_sum = 0
-    ' num_cho_sum picks the slot in loan_val and house_oth. It is set to i after each stored row,
+    ' num_cho_sum picks the slot in loan_val and house_oth. It is set to i before each stored row,
     ' so it ends as the index of the last house with a matching yearly row. The later loops over
     ' houses run from 0 to it.
     For i = 0 To Eme_house_adt1.Rows.Count - 1
@@ -1151,6 +1151,7 @@ Partial Public Class SyvolioExcel
       For j = 0 To Eme_houseyear_adt.Rows.Count - 1
 
         If Eme_house_adt1(i).house_no = Eme_houseyear_adt(j).house_no Then
+          num_cho_sum = i
           Dim position_no2 As Integer
           position_no2 = Eme_houseyear_adt(j).year - base_year
 
@@ -1247,7 +1248,6 @@ Partial Public Class SyvolioExcel
             End If
             xlSheet.Cells(28, position_no) = down_paymen(position_no2)
           End If
-          num_cho_sum = i
         End If
       Next
     Next
@@ -1718,8 +1718,8 @@ Partial Public Class SyvolioExcel
       Next
 
       ' In the year equal to sche_year, property tax is subtracted once more. This step runs only
-      ' when num_cho_sum is above 0.
-      If num_cho_sum > 0 Then
+      ' when at least one house row is read.
+      If Eme_house_adt1.Rows.Count > 0 Then
         For i2 = 0 To num_cho_sum
           If sche_year(i2) = position_no2 Then
             If Eme_house_adt1(i2).Isproperty_taxNull() = False Then
