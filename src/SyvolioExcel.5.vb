@@ -876,6 +876,7 @@ Partial Public Class SyvolioExcel
 
                 If eme_house_y6.Item(ti_lm_33).house_no = eme_house_y_t.Item(ti_lm_1).house_no Then
                     b_age03 = eme_house_y_t.Item(ti_lm_1).year - now_year
+                    ti_lm_3 = ti_lm_33
 
                     ' ti_lm_0 collects loan plus any nonzero down payment. ti_lm_as_00jl collects
                     ' other housing costs, plus property tax only when a nonzero down payment
@@ -910,9 +911,9 @@ Partial Public Class SyvolioExcel
                     ' Property tax in row 29: with a nonzero down payment it is added in year 0
                     ' and from sche_year on, but not between. With a zero or null one it is
                     ' subtracted in years 1 to sche_year - 1.
-                    If Not eme_house_y_t.Item(ti_lm_33).Isdown_paymentNull Then
+                    If Not eme_house_y_t.Item(ti_lm_1).Isdown_paymentNull Then
 
-                        If eme_house_y_t.Item(ti_lm_33).down_payment = 0 Then
+                        If eme_house_y_t.Item(ti_lm_1).down_payment = 0 Then
 
                             If b_age03 = 0 Then
                                 ti_lm_as_00_6(b_age03) = ti_lm_as_00_6(b_age03) + eme_house_y_t.Item(ti_lm_1).loan_val + eme_house_y_t.Item(ti_lm_1).house_oth + eme_house_y_t.Item(ti_lm_1).down_payment
@@ -958,7 +959,7 @@ Partial Public Class SyvolioExcel
                         ElseIf b_age03 < ti_lm_as_00_5(ti_lm_3) Then
 
                             If Not eme_house_y_t.Item(ti_lm_1).Isproperty_taxNull Then
-                                ti_lm_as_00_6(b_age03) = ti_lm_as_00_6(b_age03) + eme_house_y_t.Item(ti_lm_1).loan_val + eme_house_y_t.Item(ti_lm_1).house_oth - eme_house_y_t.Item(ti_lm_33).property_tax
+                                ti_lm_as_00_6(b_age03) = ti_lm_as_00_6(b_age03) + eme_house_y_t.Item(ti_lm_1).loan_val + eme_house_y_t.Item(ti_lm_1).house_oth - eme_house_y_t.Item(ti_lm_1).property_tax
                             Else
                                 ti_lm_as_00_6(b_age03) = ti_lm_as_00_6(b_age03) + eme_house_y_t.Item(ti_lm_1).loan_val + eme_house_y_t.Item(ti_lm_1).house_oth
                             End If
