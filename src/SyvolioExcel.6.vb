@@ -960,6 +960,7 @@ Partial Public Class SyvolioExcel
 
             For j = 0 To eme_house_mst1.Rows.Count - 1
                 If (ele(i).house_no = eme_house_mst1(j).house_no) Then
+                    nowhousenum = i
                     k2 = eme_house_mst1(j).year - b_date_now
                     If (eme_house_mst1(j).Isdown_paymentNull = False) Then
                         If (eme_house_mst1(j).down_payment = 0) Then
@@ -985,8 +986,8 @@ Partial Public Class SyvolioExcel
                     '合計する
                     k1 = eme_house_mst1(j).year - b_date_now + 6
 
-                    If (eme_house_mst1(i).Isdown_paymentNull = False) Then
-                        If (eme_house_mst1(i).down_payment = 0) Then
+                    If (eme_house_mst1(j).Isdown_paymentNull = False) Then
+                        If (eme_house_mst1(j).down_payment = 0) Then
                             If (k2 = 0) Then
                                 house_sum(k2) = house_sum(k2) + eme_house_mst1(j).loan_val + eme_house_mst1(j).house_oth + eme_house_mst1(j).down_payment
                             Else
@@ -1024,7 +1025,7 @@ Partial Public Class SyvolioExcel
                         Else
                             If (k2 < housesum(nowhousenum)) Then
                                 If (eme_house_mst1(j).Isproperty_taxNull = False) Then
-                                    house_sum(k2) = house_sum(k2) + eme_house_mst1(j).loan_val + eme_house_mst1(j).house_oth - eme_house_mst1(i).property_tax
+                                    house_sum(k2) = house_sum(k2) + eme_house_mst1(j).loan_val + eme_house_mst1(j).house_oth - eme_house_mst1(j).property_tax
                                 Else
                                     house_sum(k2) = house_sum(k2) + eme_house_mst1(j).loan_val + eme_house_mst1(j).house_oth
                                 End If
