@@ -14,6 +14,8 @@ Partial Public Class Form1
         ' The typed amount and its row must reach the database before the rows are read back
         ' below, otherwise the old row is used.
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
+        Dim college_val As Double
+        Double.TryParse(chi_edu_college_school_val6.Text, college_val)
         ' Only the first row is used. An empty result or a non-numeric selection box throws here.
         Dim chi_tbl = Me.Child_edu_tbl6TableAdapter.GetData(CInt(plan_sel_family_no.Text), CInt(sel_fami_pat_no.Text))
 
@@ -59,7 +61,7 @@ Partial Public Class Form1
                             ' one. Example: a four-year school at grade 3 with 1,000,000 entered
                             ' gives 500,000 a year. If the grade is past school_age, both values
                             ' stay 0.
-                            chl_coll_val1 = Math.Ceiling(CDbl(chi_edu_college_school_val6.Text) / (edu_mst_tbl5(0).school_age - chi_tbl(0).sch_status_grade + 1))
+                            chl_coll_val1 = Math.Ceiling(college_val / (edu_mst_tbl5(0).school_age - chi_tbl(0).sch_status_grade + 1))
                             chl_coll_val2 = chl_coll_val1
                         End If
                     Else
@@ -72,25 +74,25 @@ Partial Public Class Form1
                             all_tani = edu_mst_tbl5(0).first_year_money + edu_mst_tbl5(0).send_money + (edu_mst_tbl5(0).next_year_money + edu_mst_tbl5(0).send_money) * (edu_mst_tbl5(0).school_age - 1)
                             ' Ceiling rounds each yearly share up, so the yearly amounts can add
                             ' up to slightly more than the amount entered.
-                            chl_coll_val1 = Math.Ceiling(CDbl(chi_edu_college_school_val6.Text) * (edu_mst_tbl5(0).first_year_money + edu_mst_tbl5(0).send_money) / all_tani)
-                            chl_coll_val2 = Math.Ceiling(CDbl(chi_edu_college_school_val6.Text) * (edu_mst_tbl5(0).next_year_money + edu_mst_tbl5(0).send_money) / all_tani)
+                            chl_coll_val1 = Math.Ceiling(college_val * (edu_mst_tbl5(0).first_year_money + edu_mst_tbl5(0).send_money) / all_tani)
+                            chl_coll_val2 = Math.Ceiling(college_val * (edu_mst_tbl5(0).next_year_money + edu_mst_tbl5(0).send_money) / all_tani)
                         Else
                             ' This is the same split without the allowance: the first-year cost,
                             ' plus the later-year cost for each remaining year.
                             all_tani = edu_mst_tbl5(0).first_year_money + edu_mst_tbl5(0).next_year_money * (edu_mst_tbl5(0).school_age - 1)
-                            chl_coll_val1 = Math.Ceiling(CDbl(chi_edu_college_school_val6.Text) * edu_mst_tbl5(0).first_year_money / all_tani)
-                            chl_coll_val2 = Math.Ceiling(CDbl(chi_edu_college_school_val6.Text) * edu_mst_tbl5(0).next_year_money / all_tani)
+                            chl_coll_val1 = Math.Ceiling(college_val * edu_mst_tbl5(0).first_year_money / all_tani)
+                            chl_coll_val2 = Math.Ceiling(college_val * edu_mst_tbl5(0).next_year_money / all_tani)
                         End If
                     End If
                 Else
                     If chi_tbl(0).area_mno = "仕送り" Then
                         all_tani = edu_mst_tbl5(0).first_year_money + edu_mst_tbl5(0).send_money + (edu_mst_tbl5(0).next_year_money + edu_mst_tbl5(0).send_money) * (edu_mst_tbl5(0).school_age - 1)
-                        chl_coll_val1 = Math.Ceiling(CDbl(chi_edu_college_school_val6.Text) * (edu_mst_tbl5(0).first_year_money + edu_mst_tbl5(0).send_money) / all_tani)
-                        chl_coll_val2 = Math.Ceiling(CDbl(chi_edu_college_school_val6.Text) * (edu_mst_tbl5(0).next_year_money + edu_mst_tbl5(0).send_money) / all_tani)
+                        chl_coll_val1 = Math.Ceiling(college_val * (edu_mst_tbl5(0).first_year_money + edu_mst_tbl5(0).send_money) / all_tani)
+                        chl_coll_val2 = Math.Ceiling(college_val * (edu_mst_tbl5(0).next_year_money + edu_mst_tbl5(0).send_money) / all_tani)
                     Else
                         all_tani = edu_mst_tbl5(0).first_year_money + edu_mst_tbl5(0).next_year_money * (edu_mst_tbl5(0).school_age - 1)
-                        chl_coll_val1 = Math.Ceiling(CDbl(chi_edu_college_school_val6.Text) * edu_mst_tbl5(0).first_year_money / all_tani)
-                        chl_coll_val2 = Math.Ceiling(CDbl(chi_edu_college_school_val6.Text) * edu_mst_tbl5(0).next_year_money / all_tani)
+                        chl_coll_val1 = Math.Ceiling(college_val * edu_mst_tbl5(0).first_year_money / all_tani)
+                        chl_coll_val2 = Math.Ceiling(college_val * edu_mst_tbl5(0).next_year_money / all_tani)
                     End If
                 End If
             End If
