@@ -13,6 +13,8 @@ Partial Public Class Form1
         ' the old cost is saved and read back.
         Me.Child_edu_tbl7BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
+        Dim college_val As Double
+        Double.TryParse(chi_edu_college_school_val7.Text, college_val)
         Dim f_chkCoNoDt As moneyDataSet.child_edu_tbl7DataTable
         f_chkCoNoDt = Me.Child_edu_tbl7TableAdapter.GetData(CInt(Me.plan_sel_family_no.Text), CInt(Me.sel_fami_pat_no.Text))
         Dim base_date_Dt As moneyDataSet.fam_pat_tblDataTable
@@ -59,7 +61,7 @@ Partial Public Class Form1
                     ' stay 0.
                     If f_chkCoNoDt.Item(0).sch_status_grade <> 1 Then
                         If MstSDt.Item(0).school_age >= f_chkCoNoDt.Item(0).sch_status_grade Then
-                            thisMoney = Math.Ceiling(CDbl(Me.chi_edu_college_school_val7.Text) / (MstSDt.Item(0).school_age - f_chkCoNoDt.Item(0).sch_status_grade + 1))
+                            thisMoney = Math.Ceiling(college_val / (MstSDt.Item(0).school_age - f_chkCoNoDt.Item(0).sch_status_grade + 1))
                             nextMoney = thisMoney
                         End If
                     Else
@@ -73,12 +75,12 @@ Partial Public Class Form1
                             ' sum to slightly more than the entry. A zero divmoney yields infinity
                             ' or NaN, and CDec throws on it when storing.
                             divmoney = MstSDt.Item(0).first_year_money + MstSDt.Item(0).send_money + (MstSDt.Item(0).next_year_money + MstSDt.Item(0).send_money) * (MstSDt.Item(0).school_age - 1)
-                            thisMoney = Math.Ceiling(CDbl(Me.chi_edu_college_school_val7.Text) * (MstSDt.Item(0).first_year_money + MstSDt.Item(0).send_money) / divmoney)
-                            nextMoney = Math.Ceiling(CDbl(Me.chi_edu_college_school_val7.Text) * (MstSDt.Item(0).next_year_money + MstSDt.Item(0).send_money) / divmoney)
+                            thisMoney = Math.Ceiling(college_val * (MstSDt.Item(0).first_year_money + MstSDt.Item(0).send_money) / divmoney)
+                            nextMoney = Math.Ceiling(college_val * (MstSDt.Item(0).next_year_money + MstSDt.Item(0).send_money) / divmoney)
                         Else
                             divmoney = MstSDt.Item(0).first_year_money + MstSDt.Item(0).next_year_money * (MstSDt.Item(0).school_age - 1)
-                            thisMoney = Math.Ceiling(CDbl(Me.chi_edu_college_school_val7.Text) * (MstSDt.Item(0).first_year_money) / divmoney)
-                            nextMoney = Math.Ceiling(CDbl(Me.chi_edu_college_school_val7.Text) * (MstSDt.Item(0).next_year_money) / divmoney)
+                            thisMoney = Math.Ceiling(college_val * (MstSDt.Item(0).first_year_money) / divmoney)
+                            nextMoney = Math.Ceiling(college_val * (MstSDt.Item(0).next_year_money) / divmoney)
                         End If
 
                     End If
@@ -87,12 +89,12 @@ Partial Public Class Form1
                     ' student.
                     If f_chkCoNoDt.Item(0).area_mno = "仕送り" Then
                         divmoney = MstSDt.Item(0).first_year_money + MstSDt.Item(0).send_money + (MstSDt.Item(0).next_year_money + MstSDt.Item(0).send_money) * (MstSDt.Item(0).school_age - 1)
-                        thisMoney = Math.Ceiling(CDbl(Me.chi_edu_college_school_val7.Text) * (MstSDt.Item(0).first_year_money + MstSDt.Item(0).send_money) / divmoney)
-                        nextMoney = Math.Ceiling(CDbl(Me.chi_edu_college_school_val7.Text) * (MstSDt.Item(0).next_year_money + MstSDt.Item(0).send_money) / divmoney)
+                        thisMoney = Math.Ceiling(college_val * (MstSDt.Item(0).first_year_money + MstSDt.Item(0).send_money) / divmoney)
+                        nextMoney = Math.Ceiling(college_val * (MstSDt.Item(0).next_year_money + MstSDt.Item(0).send_money) / divmoney)
                     Else
                         divmoney = MstSDt.Item(0).first_year_money + MstSDt.Item(0).next_year_money * (MstSDt.Item(0).school_age - 1)
-                        thisMoney = Math.Ceiling(CDbl(Me.chi_edu_college_school_val7.Text) * (MstSDt.Item(0).first_year_money) / divmoney)
-                        nextMoney = Math.Ceiling(CDbl(Me.chi_edu_college_school_val7.Text) * (MstSDt.Item(0).next_year_money) / divmoney)
+                        thisMoney = Math.Ceiling(college_val * (MstSDt.Item(0).first_year_money) / divmoney)
+                        nextMoney = Math.Ceiling(college_val * (MstSDt.Item(0).next_year_money) / divmoney)
                     End If
                 End If
             End If
@@ -251,7 +253,7 @@ Partial Public Class Form1
             ' A child not yet at university overwrites the grade-based values. Here the first
             ' year's exponent is the number of years until entry, taken from the age on the base
             ' date.
-            If f_chkCoNoDt.Item(0).sch_status_mno = "" Or _
+            If f_chkCoNoDt.Item(0).sch_status_mno = "" Or f_chkCoNoDt.Item(0).sch_status_mno = "幼稚園" Or _
             f_chkCoNoDt.Item(0).sch_status_mno = "小学校" Or _
             f_chkCoNoDt.Item(0).sch_status_mno = "中学校" Or _
             f_chkCoNoDt.Item(0).sch_status_mno = "高校" Then
