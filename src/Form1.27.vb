@@ -29,6 +29,8 @@ Partial Public Class Form1
         ' Saves the edited row first, so the queries below read the stored values.
         Me.Eme_chi_edu_tbl1_1BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
+        Dim ele_school_val As Double
+        Double.TryParse(maineme_chi_edu_ele_school_val1.Text, ele_school_val)
         ' Every lookup below reads row 0. The family and pattern boxes must hold integers, and
         ' each table must return a row for them, or this handler throws.
         Dim eme_chi_edu_tbl1_1DataTable As MoneyDataSet.eme_chi_edu_tbl1_1DataTable = Me.Eme_chi_edu_tbl1_1TableAdapter.GetData(CInt(Me.plan_sel_family_no.Text), CInt(Me.sel_fami_pat_no.Text))
@@ -61,7 +63,7 @@ Partial Public Class Form1
                     ' and each share is rounded up. For example, 100000 over 3 years gives 33334 a
                     ' year, so the stored shares can add up to slightly more than the entry. The
                     ' grade must not exceed school_age.
-                    v0_temp = Math.Ceiling(CDbl(Me.maineme_chi_edu_ele_school_val1.Text) / (edu_mstDataTable(0).school_age - eme_chi_edu_tbl1_1DataTable(0).sch_status_grade + 1))
+                    v0_temp = Math.Ceiling(ele_school_val / (edu_mstDataTable(0).school_age - eme_chi_edu_tbl1_1DataTable(0).sch_status_grade + 1))
                     v1_temp = v0_temp
                 Else
                     ' Weighted split between the first year and the later years. For example, with
@@ -69,16 +71,16 @@ Partial Public Class Form1
                     ' gives 120000 for the first year and 100000 for each later year. a_temp must
                     ' not be zero.
                     a_temp = CDbl(edu_mstDataTable(0).first_year_money + edu_mstDataTable(0).next_year_money * (edu_mstDataTable(0).school_age - 1))
-                    v0_temp = Math.Ceiling(CDbl(Me.maineme_chi_edu_ele_school_val1.Text) * edu_mstDataTable(0).first_year_money / a_temp)
-                    v1_temp = Math.Ceiling(CDbl(Me.maineme_chi_edu_ele_school_val1.Text) * edu_mstDataTable(0).next_year_money / a_temp)
+                    v0_temp = Math.Ceiling(ele_school_val * edu_mstDataTable(0).first_year_money / a_temp)
+                    v1_temp = Math.Ceiling(ele_school_val * edu_mstDataTable(0).next_year_money / a_temp)
                 End If
             ElseIf eme_chi_edu_tbl1_1DataTable(0).sch_status_mno = "大学" Or eme_chi_edu_tbl1_1DataTable(0).sch_status_mno = "高校" Or eme_chi_edu_tbl1_1DataTable(0).sch_status_mno = "中学校" Then
                 v0_temp = 0.0#
                 v1_temp = v0_temp
             Else
                 a_temp = CDbl(edu_mstDataTable(0).first_year_money + edu_mstDataTable(0).next_year_money * (edu_mstDataTable(0).school_age - 1))
-                v0_temp = Math.Ceiling(CDbl(Me.maineme_chi_edu_ele_school_val1.Text) * edu_mstDataTable(0).first_year_money / a_temp)
-                v1_temp = Math.Ceiling(CDbl(Me.maineme_chi_edu_ele_school_val1.Text) * edu_mstDataTable(0).next_year_money / a_temp)
+                v0_temp = Math.Ceiling(ele_school_val * edu_mstDataTable(0).first_year_money / a_temp)
+                v1_temp = Math.Ceiling(ele_school_val * edu_mstDataTable(0).next_year_money / a_temp)
             End If
             ' An exponent of 0 means the current school year is not inflated. Each following year
             ' adds one.
@@ -209,7 +211,7 @@ Partial Public Class Form1
             ' Runs after the grade blocks, so for a child not yet in school it replaces whatever
             ' they set. The same per-year shares are used, but the first exponent becomes the
             ' number of years until elementary entry instead of 0.
-            If eme_chi_edu_tbl1_1DataTable(0).sch_status_mno = "" Then
+            If eme_chi_edu_tbl1_1DataTable(0).sch_status_mno = "" Or eme_chi_edu_tbl1_1DataTable(0).sch_status_mno = "幼稚園" Then
                 If Not fam_stru_tblDataTable(0).Isfam_birthdayNull Then
                     Dim fam_stru_tblDataTable_fam As String = fam_stru_tblDataTable(0).fam_birthday
                     Dim ss As String() = Split(fam_stru_tblDataTable_fam, "/")
@@ -286,6 +288,8 @@ Partial Public Class Form1
         ' Saves the edited row first, so the queries below read the stored values.
         Me.Eme_chi_edu_tbl1_1BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
+        Dim mid_school_val As Double
+        Double.TryParse(maineme_chi_edu_mid_school_val1.Text, mid_school_val)
         Dim eme_chi_edu_tbl1_1DataTable As MoneyDataSet.eme_chi_edu_tbl1_1DataTable = Me.Eme_chi_edu_tbl1_1TableAdapter.GetData(CInt(Me.plan_sel_family_no.Text), CInt(Me.sel_fami_pat_no.Text))
         Dim fam_pat_tblDataTable As MoneyDataSet.fam_pat_tblDataTable = Me.Fam_pat_tblTableAdapter.GetDataBy1(CInt(Me.plan_sel_family_no.Text), CInt(Me.sel_fami_pat_no.Text))
         Dim s As String() = Split(fam_pat_tblDataTable(0).base_date, "/")
@@ -305,20 +309,20 @@ Partial Public Class Form1
         If edu_mstDataTable.Rows.Count > 0 Then
             If eme_chi_edu_tbl1_1DataTable(0).sch_status_mno = "中学校" Then
                 If eme_chi_edu_tbl1_1DataTable(0).sch_status_grade <> 1 Then
-                    v0_temp = Math.Ceiling(CDbl(Me.maineme_chi_edu_mid_school_val1.Text) / (edu_mstDataTable(0).school_age - eme_chi_edu_tbl1_1DataTable(0).sch_status_grade + 1))
+                    v0_temp = Math.Ceiling(mid_school_val / (edu_mstDataTable(0).school_age - eme_chi_edu_tbl1_1DataTable(0).sch_status_grade + 1))
                     v1_temp = v0_temp
                 Else
                     a_temp = CDbl(edu_mstDataTable(0).first_year_money + edu_mstDataTable(0).next_year_money * (edu_mstDataTable(0).school_age - 1))
-                    v0_temp = Math.Ceiling(CDbl(Me.maineme_chi_edu_mid_school_val1.Text) * edu_mstDataTable(0).first_year_money / a_temp)
-                    v1_temp = Math.Ceiling(CDbl(Me.maineme_chi_edu_mid_school_val1.Text) * edu_mstDataTable(0).next_year_money / a_temp)
+                    v0_temp = Math.Ceiling(mid_school_val * edu_mstDataTable(0).first_year_money / a_temp)
+                    v1_temp = Math.Ceiling(mid_school_val * edu_mstDataTable(0).next_year_money / a_temp)
                 End If
             ElseIf eme_chi_edu_tbl1_1DataTable(0).sch_status_mno = "大学" Or eme_chi_edu_tbl1_1DataTable(0).sch_status_mno = "高校" Then
                 v0_temp = 0.0#
                 v1_temp = v0_temp
             Else
                 a_temp = CDbl(edu_mstDataTable(0).first_year_money + edu_mstDataTable(0).next_year_money * (edu_mstDataTable(0).school_age - 1))
-                v0_temp = Math.Ceiling(CDbl(Me.maineme_chi_edu_mid_school_val1.Text) * edu_mstDataTable(0).first_year_money / a_temp)
-                v1_temp = Math.Ceiling(CDbl(Me.maineme_chi_edu_mid_school_val1.Text) * edu_mstDataTable(0).next_year_money / a_temp)
+                v0_temp = Math.Ceiling(mid_school_val * edu_mstDataTable(0).first_year_money / a_temp)
+                v1_temp = Math.Ceiling(mid_school_val * edu_mstDataTable(0).next_year_money / a_temp)
             End If
             n_temp = 0.0#
             ' In the last year, only the final-year column keeps a value.
@@ -361,7 +365,7 @@ Partial Public Class Form1
             ' Unlike the elementary handler, this block also covers a child still in elementary
             ' school. Because it runs after the grade blocks, a grade value of 1 to 3 from
             ' elementary school cannot leave junior-high amounts in place.
-            If eme_chi_edu_tbl1_1DataTable(0).sch_status_mno = "" Or eme_chi_edu_tbl1_1DataTable(0).sch_status_mno = "小学校" Then
+            If eme_chi_edu_tbl1_1DataTable(0).sch_status_mno = "" Or eme_chi_edu_tbl1_1DataTable(0).sch_status_mno = "幼稚園" Or eme_chi_edu_tbl1_1DataTable(0).sch_status_mno = "小学校" Then
                 If Not fam_stru_tblDataTable(0).Isfam_birthdayNull Then
                     Dim fam_stru_tblDataTable_fam As String = fam_stru_tblDataTable(0).fam_birthday
                     Dim ss As String() = Split(fam_stru_tblDataTable_fam, "/")
