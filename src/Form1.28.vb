@@ -8,6 +8,8 @@ Partial Public Class Form1
         ' the queries below read stored rows, not the bound controls.
         Me.Eme_chi_edu_tbl1_1BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
+        Dim high_school_val As Double
+        Double.TryParse(maineme_chi_edu_high_school_val1.Text, high_school_val)
         '教育の高校の値の表示
 
         Dim dt10 As moneyDataSet.eme_chi_edu_tbl1_1DataTable
@@ -45,14 +47,14 @@ Partial Public Class Form1
             If dt10.Item(0).sch_status_mno = "高校" Then
                 If dt10.Item(0).sch_status_grade <> 1 Then
                     '本人高校２年以降
-                    first_val = Math.Ceiling(CDbl(maineme_chi_edu_high_school_val1.Text) / (CDec(dt6.Item(0).school_age) - CDec(dt10.Item(0).sch_status_grade) + 1))
+                    first_val = Math.Ceiling(high_school_val / (CDec(dt6.Item(0).school_age) - CDec(dt10.Item(0).sch_status_grade) + 1))
                     next_val = first_val
 
                 Else
                     '本人高校１年
                     t = CDbl(dt6.Item(0).first_year_money + (dt6.Item(0).next_year_money * (dt6.Item(0).school_age - 1)))
-                    first_val = Math.Ceiling(CDbl(maineme_chi_edu_high_school_val1.Text) * CDec(dt6.Item(0).first_year_money) / t)
-                    next_val = Math.Ceiling(CDbl(maineme_chi_edu_high_school_val1.Text) * CDec(dt6.Item(0).next_year_money) / t)
+                    first_val = Math.Ceiling(high_school_val * CDec(dt6.Item(0).first_year_money) / t)
+                    next_val = Math.Ceiling(high_school_val * CDec(dt6.Item(0).next_year_money) / t)
                 End If
             Else
                 If dt10.Item(0).sch_status_mno = "大学" Then
@@ -60,8 +62,8 @@ Partial Public Class Form1
                     next_val = first_val
                 Else
                     t = CDbl(dt6.Item(0).first_year_money + (dt6.Item(0).next_year_money * (dt6.Item(0).school_age - 1)))
-                    first_val = Math.Ceiling(CDbl(maineme_chi_edu_high_school_val1.Text) * CDec(dt6.Item(0).first_year_money) / t)
-                    next_val = Math.Ceiling(CDbl(maineme_chi_edu_high_school_val1.Text) * CDec(dt6.Item(0).next_year_money) / t)
+                    first_val = Math.Ceiling(high_school_val * CDec(dt6.Item(0).first_year_money) / t)
+                    next_val = Math.Ceiling(high_school_val * CDec(dt6.Item(0).next_year_money) / t)
                 End If
             End If
 
@@ -103,7 +105,7 @@ Partial Public Class Form1
 
             ' For children not yet in high school, this block replaces the grade-based values
             ' above.
-            If dt10.Item(0).sch_status_mno = "" Or dt10.Item(0).sch_status_mno = "小学校" Or dt10.Item(0).sch_status_mno = "中学校" Then
+            If dt10.Item(0).sch_status_mno = "" Or dt10.Item(0).sch_status_mno = "幼稚園" Or dt10.Item(0).sch_status_mno = "小学校" Or dt10.Item(0).sch_status_mno = "中学校" Then
                 If dt9.Item(0).Isfam_birthdayNull = False Then
                     Dim s3 As String = dt9.Item(0).fam_birthday
                     Dim t2 = Split(s3, "/")
