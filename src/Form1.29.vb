@@ -12,13 +12,15 @@ Partial Public Class Form1
     ''' Takes the university total entered in maineme_chi_edu_college_school_val1 and splits it into
     ''' yearly amounts. It then applies education inflation, saves both sets, refreshes the totals
     ''' and triggers the plan recalculation. Each Item(0) below needs its query to return at least
-    ''' one row. The text must convert to Double or the conversion throws.
+    ''' one row.
     ''' </summary>
     Private Sub maineme_chi_edu_college_school_val1_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles maineme_chi_edu_college_school_val1.Validated
         ' EndEdit pushes the pending text box value into the bound row and UpdateAll writes it.
         ' This order lets the GetData calls below read the value just entered.
         Me.Eme_chi_edu_tbl1_1BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
+        Dim college_val As Double
+        Double.TryParse(maineme_chi_edu_college_school_val1.Text, college_val)
         Dim o_eme_chi_edu_tbl1_1DataTable As eme_chi_edu_tbl1_1DataTable
         o_eme_chi_edu_tbl1_1DataTable = Me.Eme_chi_edu_tbl1_1TableAdapter.GetData(plan_sel_family_no.Text, sel_fami_pat_no.Text)
 
@@ -80,7 +82,7 @@ Partial Public Class Form1
                             ' school_age 4 and grade 3 gives 2 years of 1,500,000. Rounding up can
                             ' make the years sum above the total: 1,000,000 over 3 years gives
                             ' 333,334 each. When grade exceeds school_age, tt and val stay 0.
-                            tt = Math.Ceiling(CType(maineme_chi_edu_college_school_val1.Text, Double) / (a_edu_mstDataTable.Item(0).school_age - o_eme_chi_edu_tbl1_1DataTable.Item(0).sch_status_grade + 1))
+                            tt = Math.Ceiling(college_val / (a_edu_mstDataTable.Item(0).school_age - o_eme_chi_edu_tbl1_1DataTable.Item(0).sch_status_grade + 1))
                             val = tt
                         End If
                     Else
@@ -92,13 +94,13 @@ Partial Public Class Form1
                             ' and school_age 4 give allc1 3,400,000, so a total of 6,800,000
                             ' yields tt 2,000,000 and val 1,600,000.
                             allc1 = a_edu_mstDataTable.Item(0).first_year_money + a_edu_mstDataTable.Item(0).send_money + (a_edu_mstDataTable.Item(0).next_year_money + a_edu_mstDataTable.Item(0).send_money) * (a_edu_mstDataTable.Item(0).school_age - 1)
-                            tt = Math.Ceiling(maineme_chi_edu_college_school_val1.Text * (a_edu_mstDataTable.Item(0).first_year_money + a_edu_mstDataTable.Item(0).send_money) / allc1)
-                            val = Math.Ceiling(maineme_chi_edu_college_school_val1.Text * (a_edu_mstDataTable.Item(0).next_year_money + a_edu_mstDataTable.Item(0).send_money) / allc1)
+                            tt = Math.Ceiling(college_val * (a_edu_mstDataTable.Item(0).first_year_money + a_edu_mstDataTable.Item(0).send_money) / allc1)
+                            val = Math.Ceiling(college_val * (a_edu_mstDataTable.Item(0).next_year_money + a_edu_mstDataTable.Item(0).send_money) / allc1)
                         Else
                             Dim allc1 As Double
                             allc1 = a_edu_mstDataTable.Item(0).first_year_money + a_edu_mstDataTable.Item(0).next_year_money * (a_edu_mstDataTable.Item(0).school_age - 1)
-                            tt = Math.Ceiling(maineme_chi_edu_college_school_val1.Text * a_edu_mstDataTable.Item(0).first_year_money / allc1)
-                            val = Math.Ceiling(maineme_chi_edu_college_school_val1.Text * a_edu_mstDataTable.Item(0).next_year_money / allc1)
+                            tt = Math.Ceiling(college_val * a_edu_mstDataTable.Item(0).first_year_money / allc1)
+                            val = Math.Ceiling(college_val * a_edu_mstDataTable.Item(0).next_year_money / allc1)
                         End If
                     End If
                 Else
@@ -107,13 +109,13 @@ Partial Public Class Form1
                     If (o_eme_chi_edu_tbl1_1DataTable.Item(0).area_mno = "仕送り") Then
                         Dim allc1 As Double
                         allc1 = a_edu_mstDataTable.Item(0).first_year_money + a_edu_mstDataTable.Item(0).send_money + (a_edu_mstDataTable.Item(0).next_year_money + a_edu_mstDataTable.Item(0).send_money) * (a_edu_mstDataTable.Item(0).school_age - 1)
-                        tt = Math.Ceiling(maineme_chi_edu_college_school_val1.Text * (a_edu_mstDataTable.Item(0).first_year_money + a_edu_mstDataTable.Item(0).send_money) / allc1)
-                        val = Math.Ceiling(maineme_chi_edu_college_school_val1.Text * (a_edu_mstDataTable.Item(0).next_year_money + a_edu_mstDataTable.Item(0).send_money) / allc1)
+                        tt = Math.Ceiling(college_val * (a_edu_mstDataTable.Item(0).first_year_money + a_edu_mstDataTable.Item(0).send_money) / allc1)
+                        val = Math.Ceiling(college_val * (a_edu_mstDataTable.Item(0).next_year_money + a_edu_mstDataTable.Item(0).send_money) / allc1)
                     Else
                         Dim allc1 As Double
                         allc1 = a_edu_mstDataTable.Item(0).first_year_money + a_edu_mstDataTable.Item(0).next_year_money * (a_edu_mstDataTable.Item(0).school_age - 1)
-                        tt = Math.Ceiling(maineme_chi_edu_college_school_val1.Text * a_edu_mstDataTable.Item(0).first_year_money / allc1)
-                        val = Math.Ceiling(maineme_chi_edu_college_school_val1.Text * a_edu_mstDataTable.Item(0).next_year_money / allc1)
+                        tt = Math.Ceiling(college_val * a_edu_mstDataTable.Item(0).first_year_money / allc1)
+                        val = Math.Ceiling(college_val * a_edu_mstDataTable.Item(0).next_year_money / allc1)
                     End If
 
                 End If
@@ -271,7 +273,7 @@ Partial Public Class Form1
             ' This block runs after the grade blocks, so for these statuses it overwrites any slot
             ' they filled. The first slot is pushed s_age years into the future instead of
             ' starting at the current year.
-            If (o_eme_chi_edu_tbl1_1DataTable.Item(0).sch_status_mno = "" Or o_eme_chi_edu_tbl1_1DataTable.Item(0).sch_status_mno = "小学校" Or o_eme_chi_edu_tbl1_1DataTable.Item(0).sch_status_mno = "中学校" Or o_eme_chi_edu_tbl1_1DataTable.Item(0).sch_status_mno = "高校") Then
+            If (o_eme_chi_edu_tbl1_1DataTable.Item(0).sch_status_mno = "" Or o_eme_chi_edu_tbl1_1DataTable.Item(0).sch_status_mno = "幼稚園" Or o_eme_chi_edu_tbl1_1DataTable.Item(0).sch_status_mno = "小学校" Or o_eme_chi_edu_tbl1_1DataTable.Item(0).sch_status_mno = "中学校" Or o_eme_chi_edu_tbl1_1DataTable.Item(0).sch_status_mno = "高校") Then
                 ' i_bu becomes the child's school-year age at the base date. It is the year
                 ' difference, plus one when the birthday falls from January through April 1, since
                 ' those children join the earlier school year. With a null birthday it starts from
