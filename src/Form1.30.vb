@@ -504,6 +504,8 @@ Partial Public Class Form1
         ' calculation would use the previously stored selection and status.
         Eme_chi_edu_tbl1_2BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
+        Dim ele_school_val As Double
+        Double.TryParse(maineme_chi_edu_ele_school_val2.Text, ele_school_val)
 
         Dim child_eme_typeData As moneyDataSet.eme_chi_edu_tbl1_2DataTable
         Dim famData As moneyDataSet.fam_pat_tblDataTable
@@ -546,8 +548,8 @@ Partial Public Class Form1
                     ' Mid-course, the amount is spread evenly over the years left, counting the
                     ' current one. Example: school_age 6 and grade 4 turn 300000 into 100000 a
                     ' year. Ceiling rounds each year up, so the years together can exceed the
-                    ' entered amount. CDbl fails on empty or non-numeric text.
-                    first_val = Math.Ceiling(CDbl(Me.maineme_chi_edu_ele_school_val2.Text) / CDbl(edu_mstData(0).school_age - child_eme_typeData(0).sch_status_grade + 1))
+                    ' entered amount.
+                    first_val = Math.Ceiling(ele_school_val / CDbl(edu_mstData(0).school_age - child_eme_typeData(0).sch_status_grade + 1))
                     next_val = first_val
                 Else
                     ' From the first year on, the amount is split by the master's first-year and
@@ -555,8 +557,8 @@ Partial Public Class Form1
                     ' 650, so 650000 yields 150000 for the first year and 100000 for each later
                     ' year.
                     sum_year = CDbl(edu_mstData(0).first_year_money + edu_mstData(0).next_year_money * (edu_mstData(0).school_age - 1))
-                    first_val = Math.Ceiling(CDbl(Me.maineme_chi_edu_ele_school_val2.Text) * CDbl(edu_mstData(0).first_year_money) / sum_year)
-                    next_val = Math.Ceiling(CDbl(Me.maineme_chi_edu_ele_school_val2.Text) * CDbl(edu_mstData(0).next_year_money) / sum_year)
+                    first_val = Math.Ceiling(ele_school_val * CDbl(edu_mstData(0).first_year_money) / sum_year)
+                    next_val = Math.Ceiling(ele_school_val * CDbl(edu_mstData(0).next_year_money) / sum_year)
                 End If
             Else
                 ' Once the child is past elementary school no elementary cost remains. Every year
@@ -568,8 +570,8 @@ Partial Public Class Form1
                     ' Any other status, including empty, gets the same weighted split as a
                     ' first-year pupil.
                     sum_year = CDbl(edu_mstData(0).first_year_money + edu_mstData(0).next_year_money * (edu_mstData(0).school_age - 1))
-                    first_val = Math.Ceiling(CDbl(Me.maineme_chi_edu_ele_school_val2.Text) * CDbl(edu_mstData(0).first_year_money) / sum_year)
-                    next_val = Math.Ceiling(CDbl(Me.maineme_chi_edu_ele_school_val2.Text) * CDbl(edu_mstData(0).next_year_money) / sum_year)
+                    first_val = Math.Ceiling(ele_school_val * CDbl(edu_mstData(0).first_year_money) / sum_year)
+                    next_val = Math.Ceiling(ele_school_val * CDbl(edu_mstData(0).next_year_money) / sum_year)
                 End If
             End If
             ' sum_val_i counts years of inflation. The current grade year gets exponent 0 and each
@@ -704,9 +706,9 @@ Partial Public Class Form1
 
             End Select
 
-            ' An empty status replaces everything the Select Case set. The exponent then starts at
+            ' An empty or 幼稚園 status replaces everything the Select Case set. The exponent then starts at
             ' the number of years until the first elementary year instead of 0.
-            If child_eme_typeData(0).sch_status_mno = "" Then
+            If child_eme_typeData(0).sch_status_mno = "" Or child_eme_typeData(0).sch_status_mno = "幼稚園" Then
 
                 If Not major_upData(0).Isfam_birthdayNull Then
                     Dim after_date() As String = Split(major_upData(0).fam_birthday, "/")
