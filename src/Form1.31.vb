@@ -17,6 +17,8 @@ Partial Public Class Form1
         ' value just entered.
         Eme_chi_edu_tbl1_3BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
+        Dim ele_school_val As Double
+        Double.TryParse(maineme_chi_edu_ele_school_val3.Text, ele_school_val)
         ' Each table read here is indexed at (0). An empty result for this family and pattern
         ' throws rather than skipping the update.
         Dim educat_pers_data As moneyDataSet.eme_chi_edu_tbl1_3DataTable = Eme_chi_edu_tbl1_3TableAdapter.GetData(plan_sel_family_no.Text, sel_fami_pat_no.Text)
@@ -47,17 +49,16 @@ Partial Public Class Form1
                 If educat_pers_data(0).sch_status_grade <> 1 Then
                     ' The total is split evenly over the remaining years, counting the current
                     ' one. With school_age 6, grade 4 and 300000, that is 3 years of 100000.
-                    ' Ceiling rounds up, so the yearly sum can exceed the entry. Non-numeric text
-                    ' in the box fails the implicit conversion.
-                    n20_val = Math.Ceiling(maineme_chi_edu_ele_school_val3.Text / (base_edu_mst(0).school_age - educat_pers_data(0).sch_status_grade + 1))
+                    ' Ceiling rounds up, so the yearly sum can exceed the entry.
+                    n20_val = Math.Ceiling(ele_school_val / (base_edu_mst(0).school_age - educat_pers_data(0).sch_status_grade + 1))
                     n20_upval = n20_val
                 Else
                     ' The first year is weighted by first_year_money and later years by
                     ' next_year_money. With 150 and 100 over 6 years, int_val = 650, and 650000
                     ' splits into 150000 for the first year and 100000 for each later year.
                     int_val = (base_edu_mst(0).first_year_money + base_edu_mst(0).next_year_money * (base_edu_mst(0).school_age - 1))
-                    n20_val = Math.Ceiling(maineme_chi_edu_ele_school_val3.Text * base_edu_mst(0).first_year_money / int_val)
-                    n20_upval = Math.Ceiling(maineme_chi_edu_ele_school_val3.Text * base_edu_mst(0).next_year_money / int_val)
+                    n20_val = Math.Ceiling(ele_school_val * base_edu_mst(0).first_year_money / int_val)
+                    n20_upval = Math.Ceiling(ele_school_val * base_edu_mst(0).next_year_money / int_val)
                 End If
             ElseIf educat_pers_data(0).sch_status_mno = "大学" Or educat_pers_data(0).sch_status_mno = "高校" Or educat_pers_data(0).sch_status_mno = "中学校" Then
                 ' Past elementary school, every elementary year is zero.
@@ -65,8 +66,8 @@ Partial Public Class Form1
                 n20_upval = n20_val
             Else
                 int_val = (base_edu_mst(0).first_year_money + base_edu_mst(0).next_year_money * (base_edu_mst(0).school_age - 1))
-                n20_val = Math.Ceiling(maineme_chi_edu_ele_school_val3.Text * base_edu_mst(0).first_year_money / int_val)
-                n20_upval = Math.Ceiling(maineme_chi_edu_ele_school_val3.Text * base_edu_mst(0).next_year_money / int_val)
+                n20_val = Math.Ceiling(ele_school_val * base_edu_mst(0).first_year_money / int_val)
+                n20_upval = Math.Ceiling(ele_school_val * base_edu_mst(0).next_year_money / int_val)
             End If
 
             lp = 0
