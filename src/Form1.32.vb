@@ -276,7 +276,7 @@ Partial Public Class Form1
 
             ' A child not yet at school overrides all six years, and the exponent starts at the
             ' number of years until first grade.
-            If eme_chi_edu_tbl1_4_dt(0).sch_status_mno = "" Then
+            If eme_chi_edu_tbl1_4_dt(0).sch_status_mno = "" Or eme_chi_edu_tbl1_4_dt(0).sch_status_mno = "幼稚園" Then
 
                 Dim ag As Double
                 If Not fam_stru_tbl_dt5(0).Isfam_birthdayNull Then
