@@ -13,6 +13,8 @@ Partial Public Class Form1
         ' entered.
         Me.Eme_chi_edu_tbl1_5BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
+        Dim ele_school_val As Double
+        Double.TryParse(maineme_chi_edu_ele_school_val5.Text, ele_school_val)
 
         ' Every lookup here reads row 0 and assumes at least one row exists. An empty result
         ' throws before anything is saved.
@@ -46,7 +48,7 @@ Partial Public Class Form1
                     ' Already past first grade, so the entered amount is split evenly over the
                     ' remaining years and rounded up. With school_age 6 and grade 4 that is 3
                     ' years: 300000 / 3 = 100000 a year.
-                    ele_frt = Math.Ceiling(maineme_chi_edu_ele_school_val5.Text / (ele_edu_ret(0).school_age - ele_Eme_chi_edu_tbl1_5dt(0).sch_status_grade + 1))
+                    ele_frt = Math.Ceiling(ele_school_val / (ele_edu_ret(0).school_age - ele_Eme_chi_edu_tbl1_5dt(0).sch_status_grade + 1))
                     ele_next = ele_frt
 
                 Else
@@ -57,8 +59,8 @@ Partial Public Class Form1
                     ' later year.
                     ele_nex = ele_edu_ret(0).first_year_money + ele_edu_ret(0).next_year_money * (ele_edu_ret(0).school_age - 1)
 
-                    ele_frt = Math.Ceiling(maineme_chi_edu_ele_school_val5.Text * ele_edu_ret(0).first_year_money / ele_nex)
-                    ele_next = Math.Ceiling(maineme_chi_edu_ele_school_val5.Text * ele_edu_ret(0).next_year_money / ele_nex)
+                    ele_frt = Math.Ceiling(ele_school_val * ele_edu_ret(0).first_year_money / ele_nex)
+                    ele_next = Math.Ceiling(ele_school_val * ele_edu_ret(0).next_year_money / ele_nex)
 
                 End If
 
@@ -73,8 +75,8 @@ Partial Public Class Form1
 
                 ele_nex = ele_edu_ret(0).first_year_money + ele_edu_ret(0).next_year_money * (ele_edu_ret(0).school_age - 1)
 
-                ele_frt = Math.Ceiling(maineme_chi_edu_ele_school_val5.Text * ele_edu_ret(0).first_year_money / ele_nex)
-                ele_next = Math.Ceiling(maineme_chi_edu_ele_school_val5.Text * ele_edu_ret(0).next_year_money / ele_nex)
+                ele_frt = Math.Ceiling(ele_school_val * ele_edu_ret(0).first_year_money / ele_nex)
+                ele_next = Math.Ceiling(ele_school_val * ele_edu_ret(0).next_year_money / ele_nex)
 
             End If
 
@@ -218,9 +220,9 @@ Partial Public Class Form1
                 ele_upval6 = Math.Pow(1 + educ_p / 100, ele_swit) * ele_next
 
             End If
-            ' An empty status means the child is not yet in school, so all six years are pushed
+            ' An empty or 幼稚園 status means the child is not yet in school, so all six years are pushed
             ' forward by the years until entry.
-            If ele_Eme_chi_edu_tbl1_5dt(0).sch_status_mno = "" Then
+            If ele_Eme_chi_edu_tbl1_5dt(0).sch_status_mno = "" Or ele_Eme_chi_edu_tbl1_5dt(0).sch_status_mno = "幼稚園" Then
 
                 Dim chd_val_sd As Double
 
