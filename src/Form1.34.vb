@@ -19,6 +19,8 @@ Partial Public Class Form1
         ' binding source and is not saved.
         Eme_chi_edu_tbl1_6BindingSource.EndEdit()
         TableAdapterManager.UpdateAll(MoneyDataSet) '緊急予定［教育費］テーブル更新 
+        Dim ele_school_val As Double
+        Double.TryParse(maineme_chi_edu_ele_school_val6.Text, ele_school_val)
         ' Re-read after the save so the grade and school fields used below match what was stored.
         Dim eme_chi_edu_tbl1_6_DataTable = Eme_chi_edu_tbl1_6TableAdapter.GetData(plan_sel_family_no.Text, sel_fami_pat_no.Text)
 
@@ -58,8 +60,8 @@ Partial Public Class Form1
                 If eme_chi_edu_tbl1_6_DataTable(0).sch_status_grade <> 1 Then
                     ' Already past grade 1: the amount is split evenly over the remaining grades,
                     ' rounded up. For example, 600000 with school_age 6 at grade 4 gives 3 years
-                    ' of 200000. The Text is converted implicitly, so non-numeric input throws.
-                    one_sch = Math.Ceiling(maineme_chi_edu_ele_school_val6.Text / (edu_mstDataTable(0).school_age - eme_chi_edu_tbl1_6_DataTable(0).sch_status_grade + 1))
+                    ' of 200000.
+                    one_sch = Math.Ceiling(ele_school_val / (edu_mstDataTable(0).school_age - eme_chi_edu_tbl1_6_DataTable(0).sch_status_grade + 1))
 
                     age2 = one_sch
                 Else
@@ -70,8 +72,8 @@ Partial Public Class Form1
 
                     ' Because of Math.Ceiling, the shares can add up to slightly more than the
                     ' entered amount.
-                    one_sch = Math.Ceiling(maineme_chi_edu_ele_school_val6.Text * edu_mstDataTable(0).first_year_money / age1)
-                    age2 = Math.Ceiling(maineme_chi_edu_ele_school_val6.Text * edu_mstDataTable(0).next_year_money / age1)
+                    one_sch = Math.Ceiling(ele_school_val * edu_mstDataTable(0).first_year_money / age1)
+                    age2 = Math.Ceiling(ele_school_val * edu_mstDataTable(0).next_year_money / age1)
                 End If
 
                 '中学校、高校、大学=========================================================
@@ -81,8 +83,8 @@ Partial Public Class Form1
                 age2 = one_sch
             Else
                 age1 = edu_mstDataTable(0).first_year_money + (edu_mstDataTable(0).next_year_money * (edu_mstDataTable(0).school_age - 1))
-                one_sch = Math.Ceiling(maineme_chi_edu_ele_school_val6.Text * edu_mstDataTable(0).first_year_money / age1)
-                age2 = Math.Ceiling(maineme_chi_edu_ele_school_val6.Text * edu_mstDataTable(0).next_year_money / age1)
+                one_sch = Math.Ceiling(ele_school_val * edu_mstDataTable(0).first_year_money / age1)
+                age2 = Math.Ceiling(ele_school_val * edu_mstDataTable(0).next_year_money / age1)
             End If
             ' age_number is the exponent for cost growth. The current grade gets 0 and each later
             ' grade gets one more. For example, at 2 percent and grade 5, grade 5 gets age2 and
@@ -193,7 +195,7 @@ Partial Public Class Form1
             End If
 
             ' Not yet in school: growth starts at the number of years until grade 1 instead of 0.
-            If eme_chi_edu_tbl1_6_DataTable(0).sch_status_mno = "" Then
+            If eme_chi_edu_tbl1_6_DataTable(0).sch_status_mno = "" Or eme_chi_edu_tbl1_6_DataTable(0).sch_status_mno = "幼稚園" Then
                 If Not fam_stru_tbl_DataTable(0).Isfam_birthdayNull Then
 
                     Dim skk = fam_stru_tbl_DataTable(0).fam_birthday
