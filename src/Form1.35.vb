@@ -20,6 +20,8 @@ Partial Public Class Form1
         ' stored row, not the bound one; reversing these steps would compute from the previous
         ' value.
         TableAdapterManager.UpdateAll(Me.MoneyDataSet)
+        Dim ele_school_val As Double
+        Double.TryParse(maineme_chi_edu_ele_school_val7.Text, ele_school_val)
 
         '応急テーブルよりデータを取得
         Dim eme_chi_edu_answers As moneyDataSet.eme_chi_edu_tbl1_7DataTable
@@ -67,9 +69,8 @@ Partial Public Class Form1
                 If eme_chi_edu_answers(0).sch_status_grade <> 1 Then
                     ' Mid-school: the total is split evenly over the remaining years, counting the
                     ' current one. With school_age 6, grade 4 and 300000 entered, the divisor is
-                    ' 3, giving 100000 a year. The text box is converted implicitly, so
-                    ' non-numeric text throws.
-                    require_ele_sch_kyuu = Math.Ceiling(maineme_chi_edu_ele_school_val7.Text / (ele_school_ans(0).school_age - eme_chi_edu_answers(0).sch_status_grade + 1))
+                    ' 3, giving 100000 a year.
+                    require_ele_sch_kyuu = Math.Ceiling(ele_school_val / (ele_school_ans(0).school_age - eme_chi_edu_answers(0).sch_status_grade + 1))
                     require_ele_sch_kak = require_ele_sch_kyuu
                 Else
                     ' Grade 1 or not yet enrolled: the first year weighs first_year_money, the
@@ -77,8 +78,8 @@ Partial Public Class Form1
                     ' so 650000 entered gives 150000 for year 1 and 100000 for each later year.
                     ' Ceiling can make the six years add up to slightly more than the input.
                     all_age = ele_school_ans(0).first_year_money + ele_school_ans(0).next_year_money * (ele_school_ans(0).school_age - 1)
-                    require_ele_sch_kyuu = Math.Ceiling(maineme_chi_edu_ele_school_val7.Text * ele_school_ans(0).first_year_money / all_age)
-                    require_ele_sch_kak = Math.Ceiling(maineme_chi_edu_ele_school_val7.Text * ele_school_ans(0).next_year_money / all_age)
+                    require_ele_sch_kyuu = Math.Ceiling(ele_school_val * ele_school_ans(0).first_year_money / all_age)
+                    require_ele_sch_kak = Math.Ceiling(ele_school_val * ele_school_ans(0).next_year_money / all_age)
 
                 End If
             ElseIf eme_chi_edu_answers(0).sch_status_mno = "大学" Or _
@@ -90,8 +91,8 @@ Partial Public Class Form1
                 require_ele_sch_kak = require_ele_sch_kyuu
             Else
                 all_age = ele_school_ans(0).first_year_money + ele_school_ans(0).next_year_money * (ele_school_ans(0).school_age - 1)
-                require_ele_sch_kyuu = Math.Ceiling(maineme_chi_edu_ele_school_val7.Text * ele_school_ans(0).first_year_money / all_age)
-                require_ele_sch_kak = Math.Ceiling(maineme_chi_edu_ele_school_val7.Text * ele_school_ans(0).next_year_money / all_age)
+                require_ele_sch_kyuu = Math.Ceiling(ele_school_val * ele_school_ans(0).first_year_money / all_age)
+                require_ele_sch_kak = Math.Ceiling(ele_school_val * ele_school_ans(0).next_year_money / all_age)
 
             End If
 
@@ -233,7 +234,7 @@ Partial Public Class Form1
 
             ' Not yet enrolled: this block runs after the grade blocks and overwrites all six
             ' grades, starting growth at h7 years instead of 0.
-            If eme_chi_edu_answers(0).sch_status_mno = "" Then
+            If eme_chi_edu_answers(0).sch_status_mno = "" Or eme_chi_edu_answers(0).sch_status_mno = "幼稚園" Then
                 If Not fam_stru_answers(0).Isfam_birthdayNull Then
 
                     Dim fam_birth_res_cut_slash() As String
