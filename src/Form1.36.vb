@@ -23,6 +23,8 @@ Partial Public Class Form1
         ' The edited input is saved first because GetData below reads from the database, not from
         ' the dataset.
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
+        Dim ele_school_val As Double
+        Double.TryParse(maineme_chi_edu_ele_school_val8.Text, ele_school_val)
 
 
         '非常事態対応用費子どもの教育費を取得
@@ -66,15 +68,15 @@ Partial Public Class Form1
                     ' Even split over the years left, current year included. Example: 300000 with
                     ' school_age 6 and grade 4 gives 3 years of 100000. Ceiling rounds each year
                     ' up, so the yearly figures can add up to more than the input.
-                    ele_born = Ceiling(CDbl(maineme_chi_edu_ele_school_val8.Text) / (edumstDt(0).school_age - emechieduDt(0).sch_status_grade + 1))
+                    ele_born = Ceiling(ele_school_val / (edumstDt(0).school_age - emechieduDt(0).sch_status_grade + 1))
                     mid_born = ele_born
                 Else
                     ' Weighted split over the whole stage. Example: first_year_money 150000,
                     ' next_year_money 100000, school_age 6 gives tou1 650000. An input of 325000
                     ' then gives ele_born 75000 for year 1 and mid_born 50000 for each later year.
                     tou1 = edumstDt(0).first_year_money + edumstDt(0).next_year_money * (edumstDt(0).school_age - 1)
-                    ele_born = Ceiling(CDbl(maineme_chi_edu_ele_school_val8.Text) * edumstDt(0).first_year_money / tou1)
-                    mid_born = Ceiling(CDbl(maineme_chi_edu_ele_school_val8.Text) * edumstDt(0).next_year_money / tou1)
+                    ele_born = Ceiling(ele_school_val * edumstDt(0).first_year_money / tou1)
+                    mid_born = Ceiling(ele_school_val * edumstDt(0).next_year_money / tou1)
                 End If
 
             ElseIf emechieduDt(0).sch_status_mno = "大学" Or emechieduDt(0).sch_status_mno = "高校" Or emechieduDt(0).sch_status_mno = "中学校" Then
@@ -82,8 +84,8 @@ Partial Public Class Form1
                 mid_born = ele_born
             Else
                 tou1 = edumstDt(0).first_year_money + edumstDt(0).next_year_money * (edumstDt(0).school_age - 1)
-                ele_born = Ceiling(CDbl(maineme_chi_edu_ele_school_val8.Text) * edumstDt(0).first_year_money / tou1)
-                mid_born = Ceiling(CDbl(maineme_chi_edu_ele_school_val8.Text) * edumstDt(0).next_year_money / tou1)
+                ele_born = Ceiling(ele_school_val * edumstDt(0).first_year_money / tou1)
+                mid_born = Ceiling(ele_school_val * edumstDt(0).next_year_money / tou1)
             End If
 
             Dim plus_grade As Double
@@ -206,8 +208,8 @@ Partial Public Class Form1
             End If
 
             ' Runs after the grade blocks and overwrites all six slots when the child has no
-            ' school status yet.
-            If emechieduDt(0).sch_status_mno = "" Then
+            ' school status yet or is in 幼稚園.
+            If emechieduDt(0).sch_status_mno = "" Or emechieduDt(0).sch_status_mno = "幼稚園" Then
                 '子供の入学年数の残年数より算出する
                 Dim nokori As Double
                 If Not fam_stru_dt(0).Isfam_birthdayNull Then
@@ -302,6 +304,8 @@ Partial Public Class Form1
         '入力テーブル更新
         Me.Eme_chi_edu_tbl1_2BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
+        Dim mid_school_val As Double
+        Double.TryParse(maineme_chi_edu_mid_school_val2.Text, mid_school_val)
 
 
         '非常事態対応用費子どもの教育費を取得
@@ -337,14 +341,14 @@ Partial Public Class Form1
             If emechieduDt(0).sch_status_mno = "中学校" Then
                 If emechieduDt(0).sch_status_grade <> 1 Then
                     ' Same even split as the elementary handler, over the junior high years left.
-                    ele_born = Ceiling(CDbl(maineme_chi_edu_mid_school_val2.Text) / (edumstDt(0).school_age - emechieduDt(0).sch_status_grade + 1))
+                    ele_born = Ceiling(mid_school_val / (edumstDt(0).school_age - emechieduDt(0).sch_status_grade + 1))
                     mid_born = ele_born
                 Else
                     ' Same weighted split as the elementary handler, using the junior high master
                     ' row.
                     tou1 = edumstDt(0).first_year_money + edumstDt(0).next_year_money * (edumstDt(0).school_age - 1)
-                    ele_born = Ceiling(CDbl(maineme_chi_edu_mid_school_val2.Text) * edumstDt(0).first_year_money / tou1)
-                    mid_born = Ceiling(CDbl(maineme_chi_edu_mid_school_val2.Text) * edumstDt(0).next_year_money / tou1)
+                    ele_born = Ceiling(mid_school_val * edumstDt(0).first_year_money / tou1)
+                    mid_born = Ceiling(mid_school_val * edumstDt(0).next_year_money / tou1)
                 End If
 
 
@@ -353,8 +357,8 @@ Partial Public Class Form1
                 mid_born = ele_born
             Else
                 tou1 = edumstDt(0).first_year_money + edumstDt(0).next_year_money * (edumstDt(0).school_age - 1)
-                ele_born = Ceiling(CDbl(maineme_chi_edu_mid_school_val2.Text) * edumstDt(0).first_year_money / tou1)
-                mid_born = Ceiling(CDbl(maineme_chi_edu_mid_school_val2.Text) * edumstDt(0).next_year_money / tou1)
+                ele_born = Ceiling(mid_school_val * edumstDt(0).first_year_money / tou1)
+                mid_born = Ceiling(mid_school_val * edumstDt(0).next_year_money / tou1)
             End If
 
             Dim plus_grade As Double
@@ -397,7 +401,7 @@ Partial Public Class Form1
             End If
             ' This also runs for a child now in elementary school, so junior high years are dated
             ' from the age-based entry year, not from the current grade.
-            If emechieduDt(0).sch_status_mno = "" Or emechieduDt(0).sch_status_mno = "小学校" Then
+            If emechieduDt(0).sch_status_mno = "" Or emechieduDt(0).sch_status_mno = "幼稚園" Or emechieduDt(0).sch_status_mno = "小学校" Then
                 '子供の入学年数の残年数より算出する
                 Dim nokori As Double
                 If Not fam_stru_dt(0).Isfam_birthdayNull Then
