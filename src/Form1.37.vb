@@ -107,7 +107,7 @@ Partial Public Class Form1
             ' This runs after the grade blocks and overwrites all six amounts. For these statuses
             ' the grade is ignored, and the first year starts 13 minus the school-year age years
             ' after the base date.
-            If tbl2db(0).sch_status_mno = "" Or tbl2db(0).sch_status_mno = "小学校" Then
+            If tbl2db(0).sch_status_mno = "" Or tbl2db(0).sch_status_mno = "幼稚園" Or tbl2db(0).sch_status_mno = "小学校" Then
                 Dim agemem3 As Double
                 ' With no birthday, agemem3 stays 0. Only the base-date adjustment then applies,
                 ' so the start comes out 13 or 14 years ahead.
@@ -185,6 +185,8 @@ Partial Public Class Form1
     Private Sub maineme_chi_edu_mid_school_val4_Validated(sender As Object, e As EventArgs) Handles maineme_chi_edu_mid_school_val4.Validated
         Me.Eme_chi_edu_tbl1_4BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
+        Dim mid_school_val As Double
+        Double.TryParse(maineme_chi_edu_mid_school_val4.Text, mid_school_val)
         Dim tbl2db As moneyDataSet.eme_chi_edu_tbl1_4DataTable
         'テーブルeme_chi_edu_tbl1_4を開く
         tbl2db = Eme_chi_edu_tbl1_4TableAdapter.GetData(CInt(Me.plan_sel_family_no.Text), CInt(Me.sel_fami_pat_no.Text))
@@ -210,21 +212,21 @@ Partial Public Class Form1
                 If tbl2db(0).sch_status_grade <> 1 Then
                     ' Even split over the years left, as for box 3. A grade above school_age + 1
                     ' would make the divisor zero or negative.
-                    valcala = Math.Ceiling(CDbl(maineme_chi_edu_mid_school_val4.Text) / (mid_chi_dbtbl3(0).school_age - tbl2db(0).sch_status_grade + 1))
+                    valcala = Math.Ceiling(mid_school_val / (mid_chi_dbtbl3(0).school_age - tbl2db(0).sch_status_grade + 1))
                     valcalb = valcala
                 Else
                     ' Split by first-year and later-year weights, as for box 3.
                     valtotal3 = mid_chi_dbtbl3(0).first_year_money + (mid_chi_dbtbl3(0).next_year_money * (mid_chi_dbtbl3(0).school_age - 1))
-                    valcala = Math.Ceiling((CDbl(maineme_chi_edu_mid_school_val4.Text) * mid_chi_dbtbl3(0).first_year_money) / valtotal3)
-                    valcalb = Math.Ceiling((CDbl(maineme_chi_edu_mid_school_val4.Text) * mid_chi_dbtbl3(0).next_year_money) / valtotal3)
+                    valcala = Math.Ceiling((mid_school_val * mid_chi_dbtbl3(0).first_year_money) / valtotal3)
+                    valcalb = Math.Ceiling((mid_school_val * mid_chi_dbtbl3(0).next_year_money) / valtotal3)
                 End If
             ElseIf tbl2db(0).sch_status_mno = "大学" Or tbl2db(0).sch_status_mno = "高校" Then
                 valcala = 0
                 valcalb = valcala
             Else
                 valtotal3 = mid_chi_dbtbl3(0).first_year_money + (mid_chi_dbtbl3(0).next_year_money * (mid_chi_dbtbl3(0).school_age - 1))
-                valcala = Math.Ceiling((CDbl(maineme_chi_edu_mid_school_val4.Text) * mid_chi_dbtbl3(0).first_year_money) / valtotal3)
-                valcalb = Math.Ceiling((CDbl(maineme_chi_edu_mid_school_val4.Text) * mid_chi_dbtbl3(0).next_year_money) / valtotal3)
+                valcala = Math.Ceiling((mid_school_val * mid_chi_dbtbl3(0).first_year_money) / valtotal3)
+                valcalb = Math.Ceiling((mid_school_val * mid_chi_dbtbl3(0).next_year_money) / valtotal3)
             End If
 
             yeari3 = 0
@@ -263,7 +265,7 @@ Partial Public Class Form1
             End If
             ' Overwrites the grade-block results, as for box 3. The start is 13 minus the
             ' school-year age.
-            If tbl2db(0).sch_status_mno = "" Or tbl2db(0).sch_status_mno = "小学校" Then
+            If tbl2db(0).sch_status_mno = "" Or tbl2db(0).sch_status_mno = "幼稚園" Or tbl2db(0).sch_status_mno = "小学校" Then
                 Dim agemem3 As Double
                 If memtbl(0).Isfam_birthdayNull = False Then
 
