@@ -134,7 +134,7 @@ Partial Public Class Form1
                 high3_upval = (1 + edu_up_per / 100) ^ increase_year * high_school_next_price
             End If
             '2-2　年生まで
-            If chiDT(0).sch_status_mno = "" Or chiDT(0).sch_status_mno = "小学校" Or chiDT(0).sch_status_mno = "中学校" Then
+            If chiDT(0).sch_status_mno = "" Or chiDT(0).sch_status_mno = "幼稚園" Or chiDT(0).sch_status_mno = "小学校" Or chiDT(0).sch_status_mno = "中学校" Then
                 ' With no birthday on file, now_age stays 0 (or -1 after the base-date check),
                 ' which gives 16 or 17 years of growth.
                 Dim now_age As Double = 0
@@ -309,7 +309,7 @@ Partial Public Class Form1
                 high3_upval = (1 + edu_up_per / 100) ^ increase_year * high_school_next_price
             End If
             '2-2　年生まで
-            If chiDT(0).sch_status_mno = "" Or chiDT(0).sch_status_mno = "小学校" Or chiDT(0).sch_status_mno = "中学校" Then
+            If chiDT(0).sch_status_mno = "" Or chiDT(0).sch_status_mno = "幼稚園" Or chiDT(0).sch_status_mno = "小学校" Or chiDT(0).sch_status_mno = "中学校" Then
                 Dim now_age As Double = 0
                 '現在の年の計算==家族構成から取得した生年月日と同じ日付
                 If famDT(0).Isfam_birthdayNull = True Then
