@@ -133,7 +133,7 @@ Partial Public Class Form1
             ' This block runs after the grade blocks and overwrites all six yearly values. A child
             ' not yet in high school therefore always gets three years, offset from the base date,
             ' whatever sch_status_grade holds. Keep it last.
-            If eme_chi_edu_tbl1_44DataTable(0).sch_status_mno = "" Or eme_chi_edu_tbl1_44DataTable(0).sch_status_mno = "小学校" Or eme_chi_edu_tbl1_44DataTable(0).sch_status_mno = "中学校" Then
+            If eme_chi_edu_tbl1_44DataTable(0).sch_status_mno = "" Or eme_chi_edu_tbl1_44DataTable(0).sch_status_mno = "幼稚園" Or eme_chi_edu_tbl1_44DataTable(0).sch_status_mno = "小学校" Or eme_chi_edu_tbl1_44DataTable(0).sch_status_mno = "中学校" Then
                 Dim fam_agemonth As Double
 
                 If fam_stru_tblDataTable(0).Isfam_birthdayNull = False Then
@@ -326,7 +326,7 @@ Partial Public Class Form1
             End If
 
 
-            If eme_chi_edu_tbl1_55DataTable(0).sch_status_mno = "" Or eme_chi_edu_tbl1_55DataTable(0).sch_status_mno = "小学校" Or eme_chi_edu_tbl1_55DataTable(0).sch_status_mno = "中学校" Then
+            If eme_chi_edu_tbl1_55DataTable(0).sch_status_mno = "" Or eme_chi_edu_tbl1_55DataTable(0).sch_status_mno = "幼稚園" Or eme_chi_edu_tbl1_55DataTable(0).sch_status_mno = "小学校" Or eme_chi_edu_tbl1_55DataTable(0).sch_status_mno = "中学校" Then
                 Dim fam_agemonth As Double
 
                 If fam_stru_tblDataTable(0).Isfam_birthdayNull = False Then
