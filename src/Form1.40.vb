@@ -113,7 +113,7 @@ Partial Public Class Form1
 
             ' This block runs after the grade blocks and overwrites all six values. For these
             ' stages the current grade therefore has no effect on the result.
-            If eme_chi_edu_tbl_0.Item(0).sch_status_mno = "" Or eme_chi_edu_tbl_0.Item(0).sch_status_mno = "小学校" Or eme_chi_edu_tbl_0.Item(0).sch_status_mno = "中学校" Then
+            If eme_chi_edu_tbl_0.Item(0).sch_status_mno = "" Or eme_chi_edu_tbl_0.Item(0).sch_status_mno = "幼稚園" Or eme_chi_edu_tbl_0.Item(0).sch_status_mno = "小学校" Or eme_chi_edu_tbl_0.Item(0).sch_status_mno = "中学校" Then
                 Dim val_16 As Integer
                 Dim per_16 As Double
 
@@ -258,7 +258,7 @@ Partial Public Class Form1
             End If
 
 
-            If eme_chi_edu_tbl_0.Item(0).sch_status_mno = "" Or eme_chi_edu_tbl_0.Item(0).sch_status_mno = "小学校" Or eme_chi_edu_tbl_0.Item(0).sch_status_mno = "中学校" Then
+            If eme_chi_edu_tbl_0.Item(0).sch_status_mno = "" Or eme_chi_edu_tbl_0.Item(0).sch_status_mno = "幼稚園" Or eme_chi_edu_tbl_0.Item(0).sch_status_mno = "小学校" Or eme_chi_edu_tbl_0.Item(0).sch_status_mno = "中学校" Then
                 Dim val_16 As Integer
                 Dim per_16 As Double
 
