@@ -114,7 +114,7 @@ Partial Public Class Form1
             End If
             ' A child not yet in high school overwrites the grade-based values above. Inflation
             ' then starts from the number of years until high-school entry.
-            If eme_chi_edu_tbl1_8_dt1(0).sch_status_mno = "" Or eme_chi_edu_tbl1_8_dt1(0).sch_status_mno = "小学校" Or eme_chi_edu_tbl1_8_dt1(0).sch_status_mno = "中学校" Then
+            If eme_chi_edu_tbl1_8_dt1(0).sch_status_mno = "" Or eme_chi_edu_tbl1_8_dt1(0).sch_status_mno = "幼稚園" Or eme_chi_edu_tbl1_8_dt1(0).sch_status_mno = "小学校" Or eme_chi_edu_tbl1_8_dt1(0).sch_status_mno = "中学校" Then
                 Dim Fam_stru_tblDt2 As moneyDataSet.fam_stru_tblDataTable
                 Dim datetodayafam() As String
                 Dim datetodayafamsame As Double
