@@ -336,7 +336,7 @@ Partial Public Class Form1
             End If
 
             '初年度(+1年経験昇給)から計算開始、初年度のみ教養学校対象
-            If ds_eme_chi_edu_tbl1_2.Item(0).sch_status_mno = "" Or ds_eme_chi_edu_tbl1_2.Item(0).sch_status_mno = "小学校" Or ds_eme_chi_edu_tbl1_2.Item(0).sch_status_mno = "中学校" Or ds_eme_chi_edu_tbl1_2.Item(0).sch_status_mno = "高校" Then
+            If ds_eme_chi_edu_tbl1_2.Item(0).sch_status_mno = "" Or ds_eme_chi_edu_tbl1_2.Item(0).sch_status_mno = "幼稚園" Or ds_eme_chi_edu_tbl1_2.Item(0).sch_status_mno = "小学校" Or ds_eme_chi_edu_tbl1_2.Item(0).sch_status_mno = "中学校" Or ds_eme_chi_edu_tbl1_2.Item(0).sch_status_mno = "高校" Then
                 'child_sample_age
                 Dim tmp_kodomo_val As Double
                 ' Counts school years rather than birthdays. The count is base year minus birth
