@@ -17,6 +17,8 @@ Partial Public Class Form1
         ' read the old stored values for this child.
         Me.Eme_chi_edu_tbl1_3BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
+        Dim college_val As Double
+        Double.TryParse(maineme_chi_edu_college_school_val3.Text, college_val)
         ' Only the first row of each lookup is used, so at least one row must exist for this
         ' family and pattern. Box text that is not numeric fails the Integer conversion.
         Dim eme_chi_edu_tbl5_1 As moneyDataSet.eme_chi_edu_tbl1_3DataTable = Me.Eme_chi_edu_tbl1_3TableAdapter.GetData(CType(Me.plan_sel_family_no.Text, Integer?), CType(Me.sel_fami_pat_no.Text, Integer?))
@@ -88,7 +90,7 @@ Partial Public Class Form1
                     ' school_age, both values stay 0.
                     If eme_chi_edu_tbl5_1(0).sch_status_grade <> 1 Then
                         If edu_mst_data(0).school_age >= eme_chi_edu_tbl5_1(0).sch_status_grade Then
-                            first_year_val = (Math.Ceiling(CType(maineme_chi_edu_college_school_val3.Text, Double) / ((edu_mst_data(0).school_age - eme_chi_edu_tbl5_1(0).sch_status_grade) + 1)))
+                            first_year_val = (Math.Ceiling(college_val / ((edu_mst_data(0).school_age - eme_chi_edu_tbl5_1(0).sch_status_grade) + 1)))
                             next_year_val = first_year_val
                         End If
                     Else
@@ -101,13 +103,13 @@ Partial Public Class Form1
                             ' rounds up, so the yearly amounts can total slightly more than the
                             ' entry.
                             rate = CType(edu_mst_data(0).first_year_money + edu_mst_data(0).send_money + ((edu_mst_data(0).next_year_money + edu_mst_data(0).send_money) * (edu_mst_data(0).school_age - 1)), Double)
-                            first_year_val = Math.Ceiling(CType(maineme_chi_edu_college_school_val3.Text, Double) * CType(edu_mst_data(0).first_year_money + edu_mst_data(0).send_money, Double) / rate)
-                            next_year_val = Math.Ceiling(CType(maineme_chi_edu_college_school_val3.Text, Double) * CType(edu_mst_data(0).next_year_money + edu_mst_data(0).send_money, Double) / rate)
+                            first_year_val = Math.Ceiling(college_val * CType(edu_mst_data(0).first_year_money + edu_mst_data(0).send_money, Double) / rate)
+                            next_year_val = Math.Ceiling(college_val * CType(edu_mst_data(0).next_year_money + edu_mst_data(0).send_money, Double) / rate)
                         Else
 
                             rate = CType(edu_mst_data(0).first_year_money + (edu_mst_data(0).next_year_money * (edu_mst_data(0).school_age - 1)), Double)
-                            first_year_val = Math.Ceiling(CType(maineme_chi_edu_college_school_val3.Text, Double) * CType(edu_mst_data(0).first_year_money, Double) / rate)
-                            next_year_val = Math.Ceiling(CType(maineme_chi_edu_college_school_val3.Text, Double) * CType(edu_mst_data(0).next_year_money, Double) / rate)
+                            first_year_val = Math.Ceiling(college_val * CType(edu_mst_data(0).first_year_money, Double) / rate)
+                            next_year_val = Math.Ceiling(college_val * CType(edu_mst_data(0).next_year_money, Double) / rate)
                         End If
                     End If
                 Else
@@ -115,13 +117,13 @@ Partial Public Class Form1
                     If eme_chi_edu_tbl5_1(0).area_mno = "仕送り" Then
 
                         rate = CType(edu_mst_data(0).first_year_money + edu_mst_data(0).send_money + ((edu_mst_data(0).next_year_money + edu_mst_data(0).send_money) * (edu_mst_data(0).school_age - 1)), Double)
-                        first_year_val = Math.Ceiling(CType(maineme_chi_edu_college_school_val3.Text, Double) * CType(edu_mst_data(0).first_year_money + edu_mst_data(0).send_money, Double) / rate)
-                        next_year_val = Math.Ceiling(CType(maineme_chi_edu_college_school_val3.Text, Double) * CType(edu_mst_data(0).next_year_money + edu_mst_data(0).send_money, Double) / rate)
+                        first_year_val = Math.Ceiling(college_val * CType(edu_mst_data(0).first_year_money + edu_mst_data(0).send_money, Double) / rate)
+                        next_year_val = Math.Ceiling(college_val * CType(edu_mst_data(0).next_year_money + edu_mst_data(0).send_money, Double) / rate)
                     Else
 
                         rate = CType(edu_mst_data(0).first_year_money + (edu_mst_data(0).next_year_money * (edu_mst_data(0).school_age - 1)), Double)
-                        first_year_val = Math.Ceiling(CType(maineme_chi_edu_college_school_val3.Text, Double) * CType(edu_mst_data(0).first_year_money, Double) / rate)
-                        next_year_val = Math.Ceiling(CType(maineme_chi_edu_college_school_val3.Text, Double) * CType(edu_mst_data(0).next_year_money, Double) / rate)
+                        first_year_val = Math.Ceiling(college_val * CType(edu_mst_data(0).first_year_money, Double) / rate)
+                        next_year_val = Math.Ceiling(college_val * CType(edu_mst_data(0).next_year_money, Double) / rate)
 
                     End If
                 End If
@@ -321,7 +323,7 @@ Partial Public Class Form1
 
             ' Before university, this block overwrites the slots set above. The exponent becomes
             ' the number of years until university entry.
-            If eme_chi_edu_tbl5_1(0).sch_status_mno = "" Or eme_chi_edu_tbl5_1(0).sch_status_mno = "小学校" Or eme_chi_edu_tbl5_1(0).sch_status_mno = "中学校" Or eme_chi_edu_tbl5_1(0).sch_status_mno = "高校" Then
+            If eme_chi_edu_tbl5_1(0).sch_status_mno = "" Or eme_chi_edu_tbl5_1(0).sch_status_mno = "幼稚園" Or eme_chi_edu_tbl5_1(0).sch_status_mno = "小学校" Or eme_chi_edu_tbl5_1(0).sch_status_mno = "中学校" Or eme_chi_edu_tbl5_1(0).sch_status_mno = "高校" Then
 
                 Dim month_kid_age As Double
                 ' Age is counted in school years with an April 1 cutoff. A birthday on or before
