@@ -19,6 +19,8 @@ Partial Public Class Form1
         Eme_chi_edu_tbl1_4BindingSource.EndEdit()
 
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
+        Dim college_val As Double
+        Double.TryParse(maineme_chi_edu_college_school_val4.Text, college_val)
         ' This row and the ones below are read at index 0, so a plan with no matching row throws.
         ' Both text boxes must hold integers for CInt.
         Dim eme_chi_edu_tbl1_4DataTable = Eme_chi_edu_tbl1_4TableAdapter.GetData(CInt(Me.plan_sel_family_no.Text), CInt(Me.sel_fami_pat_no.Text))
@@ -63,7 +65,7 @@ Partial Public Class Form1
                             ' years, including the current one, and rounded up. Example:
                             ' school_age 4, grade 2 and 1,000,000 give 3 years of 333,334, so the
                             ' stored years can exceed the entry by a few units.
-                            uni_val1 = Math.Ceiling(CDbl(maineme_chi_edu_college_school_val4.Text) / CDbl(edu_mstDataTable(0).school_age - eme_chi_edu_tbl1_4DataTable(0).sch_status_grade + 1))
+                            uni_val1 = Math.Ceiling(college_val / CDbl(edu_mstDataTable(0).school_age - eme_chi_edu_tbl1_4DataTable(0).sch_status_grade + 1))
                             uni_val2 = uni_val1
                         End If
                     Else
@@ -76,12 +78,12 @@ Partial Public Class Form1
                             ' A total_pay of 0 makes the shares non-finite, and the CDec
                             ' conversions at the save can then throw OverflowException.
                             total_pay = CDbl(edu_mstDataTable(0).first_year_money + edu_mstDataTable(0).send_money + (edu_mstDataTable(0).next_year_money + edu_mstDataTable(0).send_money) * (edu_mstDataTable(0).school_age - 1))
-                            uni_val1 = Math.Ceiling(CDbl(maineme_chi_edu_college_school_val4.Text) * CDbl((edu_mstDataTable(0).first_year_money + edu_mstDataTable(0).send_money)) / total_pay)
-                            uni_val2 = Math.Ceiling(CDbl(maineme_chi_edu_college_school_val4.Text) * CDbl(edu_mstDataTable(0).next_year_money + edu_mstDataTable(0).send_money) / total_pay)
+                            uni_val1 = Math.Ceiling(college_val * CDbl((edu_mstDataTable(0).first_year_money + edu_mstDataTable(0).send_money)) / total_pay)
+                            uni_val2 = Math.Ceiling(college_val * CDbl(edu_mstDataTable(0).next_year_money + edu_mstDataTable(0).send_money) / total_pay)
                         Else
                             total_pay = CDbl(edu_mstDataTable(0).first_year_money + edu_mstDataTable(0).next_year_money * (edu_mstDataTable(0).school_age - 1))
-                            uni_val1 = Math.Ceiling(CDbl(maineme_chi_edu_college_school_val4.Text) * CDbl(edu_mstDataTable(0).first_year_money) / total_pay)
-                            uni_val2 = Math.Ceiling(CDbl(maineme_chi_edu_college_school_val4.Text) * CDbl(edu_mstDataTable(0).next_year_money) / total_pay)
+                            uni_val1 = Math.Ceiling(college_val * CDbl(edu_mstDataTable(0).first_year_money) / total_pay)
+                            uni_val2 = Math.Ceiling(college_val * CDbl(edu_mstDataTable(0).next_year_money) / total_pay)
                         End If
                     End If
                 Else
@@ -89,12 +91,12 @@ Partial Public Class Form1
                     ' university.
                     If eme_chi_edu_tbl1_4DataTable(0).area_mno = "仕送り" Then
                         total_pay = CDbl(edu_mstDataTable(0).first_year_money + edu_mstDataTable(0).send_money + (edu_mstDataTable(0).next_year_money + edu_mstDataTable(0).send_money) * (edu_mstDataTable(0).school_age - 1))
-                        uni_val1 = Math.Ceiling(CDbl(maineme_chi_edu_college_school_val4.Text) * CDbl((edu_mstDataTable(0).first_year_money + edu_mstDataTable(0).send_money)) / total_pay)
-                        uni_val2 = Math.Ceiling(CDbl(maineme_chi_edu_college_school_val4.Text) * CDbl((edu_mstDataTable(0).next_year_money + edu_mstDataTable(0).send_money)) / total_pay)
+                        uni_val1 = Math.Ceiling(college_val * CDbl((edu_mstDataTable(0).first_year_money + edu_mstDataTable(0).send_money)) / total_pay)
+                        uni_val2 = Math.Ceiling(college_val * CDbl((edu_mstDataTable(0).next_year_money + edu_mstDataTable(0).send_money)) / total_pay)
                     Else
                         total_pay = CDbl(edu_mstDataTable(0).first_year_money + edu_mstDataTable(0).next_year_money * (edu_mstDataTable(0).school_age - 1))
-                        uni_val1 = Math.Ceiling(CDbl(maineme_chi_edu_college_school_val4.Text) * CDbl(edu_mstDataTable(0).first_year_money) / total_pay)
-                        uni_val2 = Math.Ceiling(CDbl(maineme_chi_edu_college_school_val4.Text) * CDbl((edu_mstDataTable(0).next_year_money)) / total_pay)
+                        uni_val1 = Math.Ceiling(college_val * CDbl(edu_mstDataTable(0).first_year_money) / total_pay)
+                        uni_val2 = Math.Ceiling(college_val * CDbl((edu_mstDataTable(0).next_year_money)) / total_pay)
                     End If
                 End If
             End If
