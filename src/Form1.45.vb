@@ -363,7 +363,7 @@ Partial Public Class Form1
 
             ' This case covers children not yet at university. Year 1 starts at the exponent yr1
             ' instead of 0, so inflation covers the wait until entry.
-            If dteschoolyearDataTable5(0).sch_status_mno = "" Or dteschoolyearDataTable5(0).sch_status_mno = "小学校" Or dteschoolyearDataTable5(0).sch_status_mno = "中学校" Or dteschoolyearDataTable5(0).sch_status_mno = "高校" Then
+            If dteschoolyearDataTable5(0).sch_status_mno = "" Or dteschoolyearDataTable5(0).sch_status_mno = "幼稚園" Or dteschoolyearDataTable5(0).sch_status_mno = "小学校" Or dteschoolyearDataTable5(0).sch_status_mno = "中学校" Or dteschoolyearDataTable5(0).sch_status_mno = "高校" Then
                 Dim nenrei As Double
                 If dtefam_stru_tbl5(0).Isfam_birthdayNull = False Then
                     Dim mi1 As String() = Split(dtefam_stru_tbl5(0).fam_birthday, "/")
