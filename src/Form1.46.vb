@@ -10,6 +10,8 @@ Partial Public Class Form1
         ' the values from before this edit.
         Eme_chi_edu_tbl1_6BindingSource.EndEdit()
         TableAdapterManager.UpdateAll(Me.MoneyDataSet)
+        Dim college_val As Double
+        Double.TryParse(maineme_chi_edu_college_school_val6.Text, college_val)
         ' Only row 0 is used; an empty result throws.
         Dim emerg As moneyDataSet.eme_chi_edu_tbl1_6DataTable = Eme_chi_edu_tbl1_6TableAdapter.GetData(plan_sel_family_no.Text, sel_fami_pat_no.Text)
         Dim Fam_pat As moneyDataSet.fam_pat_tblDataTable = Fam_pat_tblTableAdapter.GetDataBy1(plan_sel_family_no.Text, sel_fami_pat_no.Text)
@@ -34,8 +36,6 @@ Partial Public Class Form1
         Dim edu As moneyDataSet.edu_mstDataTable = Edu_mstTableAdapter.GetData(lastke)
         ' With no master row for the key nothing is stored, shown or recalculated.
         If edu.Rows.Count > 0 Then
-            ' The field text is converted to Double at run time; non-numeric text throws
-            ' InvalidCastException.
             Dim cval, lval As Double
             ' "社会人" gets zero for every year.
             If emerg(0).collenge_mno = "社会人" Then
@@ -49,7 +49,7 @@ Partial Public Class Form1
                             ' remaining years, rounded up. Example: 2,000,000 with school_age 4
                             ' and grade 3 gives 1,000,000 for each of 2 years. When grade exceeds
                             ' school_age both stay 0.
-                            lval = Math.Ceiling(maineme_chi_edu_college_school_val6.Text / (edu(0).school_age - emerg(0).sch_status_grade + 1))
+                            lval = Math.Ceiling(college_val / (edu(0).school_age - emerg(0).sch_status_grade + 1))
                             cval = lval
                         End If
                     Else
@@ -61,24 +61,24 @@ Partial Public Class Form1
                             Dim sum As Double = edu(0).first_year_money + edu(0).send_money + (edu(0).next_year_money + edu(0).send_money) * (edu(0).school_age - 1)
                             ' Each year is rounded up, so the years together can exceed the
                             ' entered total by a few units.
-                            lval = Math.Ceiling(maineme_chi_edu_college_school_val6.Text * (edu(0).first_year_money + edu(0).send_money) / sum)
-                            cval = Math.Ceiling(maineme_chi_edu_college_school_val6.Text * (edu(0).next_year_money + edu(0).send_money) / sum)
+                            lval = Math.Ceiling(college_val * (edu(0).first_year_money + edu(0).send_money) / sum)
+                            cval = Math.Ceiling(college_val * (edu(0).next_year_money + edu(0).send_money) / sum)
                         Else
                             Dim sum As Double = edu(0).first_year_money + (edu(0).next_year_money) * (edu(0).school_age - 1)
-                            lval = Math.Ceiling(maineme_chi_edu_college_school_val6.Text * (edu(0).first_year_money) / sum)
-                            cval = Math.Ceiling(maineme_chi_edu_college_school_val6.Text * (edu(0).next_year_money) / sum)
+                            lval = Math.Ceiling(college_val * (edu(0).first_year_money) / sum)
+                            cval = Math.Ceiling(college_val * (edu(0).next_year_money) / sum)
                         End If
                     End If
                 Else
                     If emerg(0).area_mno = "仕送り" Then
                         Dim sum As Double = edu(0).first_year_money + edu(0).send_money + _
                        (edu(0).next_year_money + edu(0).send_money) * (edu(0).school_age - 1)
-                        lval = Math.Ceiling(CDbl(maineme_chi_edu_college_school_val6.Text) * (edu(0).first_year_money + edu(0).send_money) / sum)
-                        cval = Math.Ceiling(CDbl(maineme_chi_edu_college_school_val6.Text) * (edu(0).next_year_money + edu(0).send_money) / sum)
+                        lval = Math.Ceiling(college_val * (edu(0).first_year_money + edu(0).send_money) / sum)
+                        cval = Math.Ceiling(college_val * (edu(0).next_year_money + edu(0).send_money) / sum)
                     Else
                         Dim sum As Double = edu(0).first_year_money + edu(0).next_year_money * (edu(0).school_age - 1)
-                        lval = Math.Ceiling(CDbl(maineme_chi_edu_college_school_val6.Text) * edu(0).first_year_money / sum)
-                        cval = Math.Ceiling(CDbl(maineme_chi_edu_college_school_val6.Text) * edu(0).next_year_money / sum)
+                        lval = Math.Ceiling(college_val * edu(0).first_year_money / sum)
+                        cval = Math.Ceiling(college_val * edu(0).next_year_money / sum)
                     End If
                 End If
             End If
@@ -218,9 +218,9 @@ Partial Public Class Form1
                     vk3 = (1 + ed_up / 100) ^ junl * cval
                 End If
             End If
-            ' An empty status counts as not yet at university. This runs after the grade blocks,
+            ' An empty or 幼稚園 status counts as not yet at university. This runs after the grade blocks,
             ' so for such a child these values replace theirs.
-            If emerg(0).sch_status_mno = "" Or emerg(0).sch_status_mno = "小学校" Or emerg(0).sch_status_mno = "中学校" Or emerg(0).sch_status_mno = "高校" Then
+            If emerg(0).sch_status_mno = "" Or emerg(0).sch_status_mno = "幼稚園" Or emerg(0).sch_status_mno = "小学校" Or emerg(0).sch_status_mno = "中学校" Or emerg(0).sch_status_mno = "高校" Then
                 Dim tempage As Double
                 ' With a null birthday tempage stays 0 before the base-date adjustment.
                 If Not family(0).Isfam_birthdayNull Then
