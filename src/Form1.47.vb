@@ -261,7 +261,7 @@ Partial Public Class Form1
             End If
             ' This runs after the grade blocks, so for a child not yet at university its values
             ' replace the ones they set.
-            If Eme(0).sch_status_mno = "" Or Eme(0).sch_status_mno = "小学校" Or Eme(0).sch_status_mno = "中学校" Or Eme(0).sch_status_mno = "高校" Then
+            If Eme(0).sch_status_mno = "" Or Eme(0).sch_status_mno = "幼稚園" Or Eme(0).sch_status_mno = "小学校" Or Eme(0).sch_status_mno = "中学校" Or Eme(0).sch_status_mno = "高校" Then
 
                 ' With a null birthday, up_age starts at 0.
                 If Not fam_stru(0).Isfam_birthdayNull Then
