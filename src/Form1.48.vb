@@ -254,7 +254,7 @@ Partial Class Form1
             ' For a child not yet at university, this block overwrites every slot the grade blocks
             ' above may have set. It must stay after them. Inflation starts at start_idx years
             ' instead of 0.
-            If chi_edu_dt(0).sch_status_mno = "" Or chi_edu_dt(0).sch_status_mno = "小学校" Or chi_edu_dt(0).sch_status_mno = "中学校" Or chi_edu_dt(0).sch_status_mno = "高校" Then
+            If chi_edu_dt(0).sch_status_mno = "" Or chi_edu_dt(0).sch_status_mno = "幼稚園" Or chi_edu_dt(0).sch_status_mno = "小学校" Or chi_edu_dt(0).sch_status_mno = "中学校" Or chi_edu_dt(0).sch_status_mno = "高校" Then
                 If Not fam_dt(0).Isfam_birthdayNull Then
                     Dim fam_base_date As String = fam_dt(0).fam_birthday
                     Dim user_base_date As String() = Split(fam_base_date, "/")
