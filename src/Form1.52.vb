@@ -26,6 +26,8 @@ Partial Public Class Form1
         ' newly entered cost rather than the old row.
         Me.Eme_chi_edu_tbl2_1BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
+        Dim mid_school_val As Double
+        Double.TryParse(subeme_chi_edu_mid_school_val1.Text, mid_school_val)
 
         Dim Eme_chi_edu_tbl2_1dt As moneyDataSet.eme_chi_edu_tbl2_1DataTable
         ' Each lookup takes row 0 without checking the count. Both key text boxes must convert
@@ -79,16 +81,14 @@ Partial Public Class Form1
                     ' Ceiling rounds each share up, so the sum can exceed the total by less than
                     ' one per year.
                     tmp_kari_year = Edu_mstdt(0).first_year_money + Edu_mstdt(0).next_year_money * (Edu_mstdt(0).school_age - 1)
-                    ' The text box value is converted implicitly, so it must be numeric or the
-                    ' multiplication throws.
-                    up_cost1 = Math.Ceiling((subeme_chi_edu_mid_school_val1.Text * Edu_mstdt(0).first_year_money) / tmp_kari_year)
-                    up_cost2 = Math.Ceiling((subeme_chi_edu_mid_school_val1.Text * Edu_mstdt(0).next_year_money) / tmp_kari_year)
+                    up_cost1 = Math.Ceiling((mid_school_val * Edu_mstdt(0).first_year_money) / tmp_kari_year)
+                    up_cost2 = Math.Ceiling((mid_school_val * Edu_mstdt(0).next_year_money) / tmp_kari_year)
                 Else
                     ' From the second year on, the total is spread evenly over the years left,
                     ' counting the current one. Example: school_age 3, grade 2 gives 2 years, so
                     ' 1000 becomes 500 each. Both amounts are equal so the grade blocks can use
                     ' up_cost2.
-                    up_cost1 = Math.Ceiling(subeme_chi_edu_mid_school_val1.Text / ((Edu_mstdt(0).school_age - Eme_chi_edu_tbl2_1dt(0).sch_status_grade) + 1))
+                    up_cost1 = Math.Ceiling(mid_school_val / ((Edu_mstdt(0).school_age - Eme_chi_edu_tbl2_1dt(0).sch_status_grade) + 1))
                     up_cost2 = up_cost1
                 End If
             ElseIf Eme_chi_edu_tbl2_1dt(0).sch_status_mno = "大学" Or Eme_chi_edu_tbl2_1dt(0).sch_status_mno = "高校" Then
@@ -98,8 +98,8 @@ Partial Public Class Form1
             Else
                 ' Not yet in middle school: use the same proportional split as a first-year pupil.
                 tmp_kari_year = Edu_mstdt(0).first_year_money + Edu_mstdt(0).next_year_money * (Edu_mstdt(0).school_age - 1)
-                up_cost1 = Math.Ceiling((subeme_chi_edu_mid_school_val1.Text * Edu_mstdt(0).first_year_money) / tmp_kari_year)
-                up_cost2 = Math.Ceiling((subeme_chi_edu_mid_school_val1.Text * Edu_mstdt(0).next_year_money) / tmp_kari_year)
+                up_cost1 = Math.Ceiling((mid_school_val * Edu_mstdt(0).first_year_money) / tmp_kari_year)
+                up_cost2 = Math.Ceiling((mid_school_val * Edu_mstdt(0).next_year_money) / tmp_kari_year)
             End If
 
             ' i is the number of years of inflation applied. At 0 the amount is left as it is.
@@ -143,8 +143,8 @@ Partial Public Class Form1
             End If
 
             ' This runs after the grade blocks and replaces everything they set when there is no
-            ' school status or the child is in elementary school.
-            If Eme_chi_edu_tbl2_1dt(0).sch_status_mno = "" Or Eme_chi_edu_tbl2_1dt(0).sch_status_mno = "小学校" Then
+            ' school status or the child is in 幼稚園 or elementary school.
+            If Eme_chi_edu_tbl2_1dt(0).sch_status_mno = "" Or Eme_chi_edu_tbl2_1dt(0).sch_status_mno = "幼稚園" Or Eme_chi_edu_tbl2_1dt(0).sch_status_mno = "小学校" Then
                 If Not (Fam_stru_tbl(0).Isfam_birthdayNull) Then
                     Dim tmpbuf As String()
                     tmpbuf = Split(Fam_stru_tbl(0).fam_birthday, "/")
@@ -223,6 +223,8 @@ Partial Public Class Form1
 
         Me.Eme_chi_edu_tbl2_1BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
+        Dim high_school_val As Double
+        Double.TryParse(subeme_chi_edu_high_school_val1.Text, high_school_val)
 
         Dim Eme_chi_edu_tbl2_1dt As moneyDataSet.eme_chi_edu_tbl2_1DataTable
         Eme_chi_edu_tbl2_1dt = Eme_chi_edu_tbl2_1TableAdapter.GetData(CInt(plan_sel_family_no.Text), CInt(sel_fami_pat_no.Text))
@@ -267,10 +269,10 @@ Partial Public Class Form1
             If Eme_chi_edu_tbl2_1dt(0).sch_status_mno = "高校" Then
                 If Eme_chi_edu_tbl2_1dt(0).sch_status_grade = 1 Then
                     tmp_kari_year = Edu_mstdt(0).first_year_money + Edu_mstdt(0).next_year_money * (Edu_mstdt(0).school_age - 1)
-                    up_cost1 = Math.Ceiling((subeme_chi_edu_high_school_val1.Text * Edu_mstdt(0).first_year_money) / tmp_kari_year)
-                    up_cost2 = Math.Ceiling((subeme_chi_edu_high_school_val1.Text * Edu_mstdt(0).next_year_money) / tmp_kari_year)
+                    up_cost1 = Math.Ceiling((high_school_val * Edu_mstdt(0).first_year_money) / tmp_kari_year)
+                    up_cost2 = Math.Ceiling((high_school_val * Edu_mstdt(0).next_year_money) / tmp_kari_year)
                 Else
-                    up_cost1 = Math.Ceiling(subeme_chi_edu_high_school_val1.Text / ((Edu_mstdt(0).school_age - Eme_chi_edu_tbl2_1dt(0).sch_status_grade) + 1))
+                    up_cost1 = Math.Ceiling(high_school_val / ((Edu_mstdt(0).school_age - Eme_chi_edu_tbl2_1dt(0).sch_status_grade) + 1))
                     up_cost2 = up_cost1
                 End If
             ElseIf Eme_chi_edu_tbl2_1dt(0).sch_status_mno = "大学" Then
@@ -278,8 +280,8 @@ Partial Public Class Form1
                 up_cost2 = up_cost1
             Else
                 tmp_kari_year = Edu_mstdt(0).first_year_money + Edu_mstdt(0).next_year_money * (Edu_mstdt(0).school_age - 1)
-                up_cost1 = Math.Ceiling((subeme_chi_edu_high_school_val1.Text * Edu_mstdt(0).first_year_money) / tmp_kari_year)
-                up_cost2 = Math.Ceiling((subeme_chi_edu_high_school_val1.Text * Edu_mstdt(0).next_year_money) / tmp_kari_year)
+                up_cost1 = Math.Ceiling((high_school_val * Edu_mstdt(0).first_year_money) / tmp_kari_year)
+                up_cost2 = Math.Ceiling((high_school_val * Edu_mstdt(0).next_year_money) / tmp_kari_year)
             End If
 
             i = 0
@@ -319,7 +321,7 @@ Partial Public Class Form1
             End If
             ' Middle-school pupils are included here, so the grade blocks above are replaced for
             ' them too.
-            If Eme_chi_edu_tbl2_1dt(0).sch_status_mno = "" Or Eme_chi_edu_tbl2_1dt(0).sch_status_mno = "小学校" Or Eme_chi_edu_tbl2_1dt(0).sch_status_mno = "中学校" Then
+            If Eme_chi_edu_tbl2_1dt(0).sch_status_mno = "" Or Eme_chi_edu_tbl2_1dt(0).sch_status_mno = "幼稚園" Or Eme_chi_edu_tbl2_1dt(0).sch_status_mno = "小学校" Or Eme_chi_edu_tbl2_1dt(0).sch_status_mno = "中学校" Then
                 If Not (Fam_stru_tbl(0).Isfam_birthdayNull) Then
                     Dim tmpbuf As String()
                     tmpbuf = Split(Fam_stru_tbl(0).fam_birthday, "/")
