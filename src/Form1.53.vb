@@ -42,6 +42,8 @@ Partial Public Class Form1
         ' from the database rather than from MoneyDataSet.
         Me.Eme_chi_edu_tbl2_1BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
+        Dim college_val As Double
+        Double.TryParse(subeme_chi_edu_college_school_val1.Text, college_val)
         Dim eme_chi_edu_DataTable As moneyDataSet.eme_chi_edu_tbl2_1DataTable
         ' Item(0) is used throughout, so at least one row must exist for this family and pattern,
         ' or an exception is raised.
@@ -100,7 +102,7 @@ Partial Public Class Form1
                             ' years left, school_age - grade + 1. For example, 2,000,000 with
                             ' school_age 4 and grade 3 gives 1,000,000 a year. If grade exceeds
                             ' school_age, both stay 0.
-                            aver_first = Math.Ceiling(subeme_chi_edu_college_school_val1.Text / (edu_mstDataTable.Item(0).school_age - eme_chi_edu_DataTable.Item(0).sch_status_grade + 1))
+                            aver_first = Math.Ceiling(college_val / (edu_mstDataTable.Item(0).school_age - eme_chi_edu_DataTable.Item(0).sch_status_grade + 1))
                             aver_next = aver_first
 
                         End If
@@ -111,8 +113,8 @@ Partial Public Class Form1
                             ' each year's weight.
                             all = edu_mstDataTable.Item(0).first_year_money + edu_mstDataTable.Item(0).send_money + (edu_mstDataTable.Item(0).next_year_money + edu_mstDataTable.Item(0).send_money) * (edu_mstDataTable.Item(0).school_age - 1)
 
-                            aver_first = Math.Ceiling(subeme_chi_edu_college_school_val1.Text * (edu_mstDataTable.Item(0).first_year_money + edu_mstDataTable.Item(0).send_money) / all)
-                            aver_next = Math.Ceiling(subeme_chi_edu_college_school_val1.Text * (edu_mstDataTable.Item(0).next_year_money + edu_mstDataTable.Item(0).send_money) / all)
+                            aver_first = Math.Ceiling(college_val * (edu_mstDataTable.Item(0).first_year_money + edu_mstDataTable.Item(0).send_money) / all)
+                            aver_next = Math.Ceiling(college_val * (edu_mstDataTable.Item(0).next_year_money + edu_mstDataTable.Item(0).send_money) / all)
 
 
                         Else
@@ -122,8 +124,8 @@ Partial Public Class Form1
                             ' Ceiling can make the yearly sum slightly exceed the entry.
                             all = edu_mstDataTable.Item(0).first_year_money + (edu_mstDataTable.Item(0).next_year_money) * (edu_mstDataTable.Item(0).school_age - 1)
 
-                            aver_first = Math.Ceiling(subeme_chi_edu_college_school_val1.Text * edu_mstDataTable.Item(0).first_year_money / all)
-                            aver_next = Math.Ceiling(subeme_chi_edu_college_school_val1.Text * edu_mstDataTable.Item(0).next_year_money / all)
+                            aver_first = Math.Ceiling(college_val * edu_mstDataTable.Item(0).first_year_money / all)
+                            aver_next = Math.Ceiling(college_val * edu_mstDataTable.Item(0).next_year_money / all)
 
                         End If
                     End If
@@ -133,15 +135,15 @@ Partial Public Class Form1
                     If eme_chi_edu_DataTable.Item(0).area_mno = "仕送り" Then
                         all = edu_mstDataTable.Item(0).first_year_money + edu_mstDataTable.Item(0).send_money + (edu_mstDataTable.Item(0).next_year_money + edu_mstDataTable.Item(0).send_money) * (edu_mstDataTable.Item(0).school_age - 1)
 
-                        aver_first = Math.Ceiling(subeme_chi_edu_college_school_val1.Text * (edu_mstDataTable.Item(0).first_year_money + edu_mstDataTable.Item(0).send_money) / all)
-                        aver_next = Math.Ceiling(subeme_chi_edu_college_school_val1.Text * (edu_mstDataTable.Item(0).next_year_money + edu_mstDataTable.Item(0).send_money) / all)
+                        aver_first = Math.Ceiling(college_val * (edu_mstDataTable.Item(0).first_year_money + edu_mstDataTable.Item(0).send_money) / all)
+                        aver_next = Math.Ceiling(college_val * (edu_mstDataTable.Item(0).next_year_money + edu_mstDataTable.Item(0).send_money) / all)
 
 
                     Else
                         all = edu_mstDataTable.Item(0).first_year_money + edu_mstDataTable.Item(0).next_year_money * (edu_mstDataTable.Item(0).school_age - 1)
 
-                        aver_first = Math.Ceiling(subeme_chi_edu_college_school_val1.Text * edu_mstDataTable.Item(0).first_year_money / all)
-                        aver_next = Math.Ceiling(subeme_chi_edu_college_school_val1.Text * edu_mstDataTable.Item(0).next_year_money / all)
+                        aver_first = Math.Ceiling(college_val * edu_mstDataTable.Item(0).first_year_money / all)
+                        aver_next = Math.Ceiling(college_val * edu_mstDataTable.Item(0).next_year_money / all)
 
                     End If
 
@@ -353,7 +355,7 @@ Partial Public Class Form1
             ' same school_age, so for a child not yet in university the grade has no effect. Its
             ' exponent starts at the number of years before the first university year instead of
             ' 0.
-            If eme_chi_edu_DataTable.Item(0).sch_status_mno = "" Or eme_chi_edu_DataTable.Item(0).sch_status_mno = "小学校" Or eme_chi_edu_DataTable.Item(0).sch_status_mno = "中学校" Or eme_chi_edu_DataTable.Item(0).sch_status_mno = "高校" Then
+            If eme_chi_edu_DataTable.Item(0).sch_status_mno = "" Or eme_chi_edu_DataTable.Item(0).sch_status_mno = "幼稚園" Or eme_chi_edu_DataTable.Item(0).sch_status_mno = "小学校" Or eme_chi_edu_DataTable.Item(0).sch_status_mno = "中学校" Or eme_chi_edu_DataTable.Item(0).sch_status_mno = "高校" Then
                 If fam_stru_tblDataTable.Item(0).Isfam_birthdayNull = False Then
 
                     ' The age is the difference in years, plus one when the birthday falls on 1
