@@ -361,6 +361,8 @@ Partial Public Class Form1
         ' status, grade and keys used match what was just entered.
         Me.Eme_chi_edu_tbl2_2BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
+        Dim ele_school_val As Double
+        Double.TryParse(subeme_chi_edu_ele_school_val2.Text, ele_school_val)
 
         Dim subeme_chi_edu_tbl2_2DataTable As moneyDataSet.eme_chi_edu_tbl2_2DataTable
         ''@ 抽出２
@@ -424,24 +426,23 @@ Partial Public Class Form1
                 If subeme_chi_edu_tbl2_2DataTable(0).sch_status_grade <> 1 Then
                     '@ ele_cv1(仮変数）＝Int(@学校教育２．入力教育費／@年額計算月数）
                     '@ele_cv2(仮変数）
-                    ele_cv1 = Math.Ceiling(subeme_chi_edu_ele_school_val2.Text / (edu_mstDataTable(0).school_age - subeme_chi_edu_tbl2_2DataTable(0).sch_status_grade + 1))
+                    ele_cv1 = Math.Ceiling(ele_school_val / (edu_mstDataTable(0).school_age - subeme_chi_edu_tbl2_2DataTable(0).sch_status_grade + 1))
                     ' The entry is spread evenly over the years left, including the current grade:
                     ' 600000 with school_age 6 at grade 3 gives 600000 / 4 = 150000 each year, and
-                    ' Ceiling turns 500000 / 3 into 166667. The text box value is converted
-                    ' implicitly, so non-numeric text throws here.
+                    ' Ceiling turns 500000 / 3 into 166667.
                     ele_cv2 = ele_cv1
                 Else
                     ''@ 小学校２分割の場合
                     '@ senFirst（一年目）＝Int(@学校教育２．単年度当初＋次年度以降*(@教育マスタの在学年数-1）
                     senFirst = edu_mstDataTable(0).first_year_money + edu_mstDataTable(0).next_year_money * (edu_mstDataTable(0).school_age - 1)
                     '@ ele_cv1（仮変数）
-                    ele_cv1 = Math.Ceiling(subeme_chi_edu_ele_school_val2.Text * edu_mstDataTable(0).first_year_money / senFirst)
+                    ele_cv1 = Math.Ceiling(ele_school_val * edu_mstDataTable(0).first_year_money / senFirst)
                     ' With ele_cv1 above, the entry is split in the master's first-year to
                     ' later-year ratio. Example: first_year_money 100, next_year_money 80 and
                     ' school_age 6 give senFirst 500; an entry of 1000 gives ele_cv1 200 and
                     ' ele_cv2 160, and 200 + 5 * 160 = 1000. Ceiling can push the total slightly
                     ' above the entry.
-                    ele_cv2 = Math.Ceiling(subeme_chi_edu_ele_school_val2.Text * edu_mstDataTable(0).next_year_money / senFirst)
+                    ele_cv2 = Math.Ceiling(ele_school_val * edu_mstDataTable(0).next_year_money / senFirst)
                 End If
                 ''中学校処理
             ElseIf subeme_chi_edu_tbl2_2DataTable(0).sch_status_mno = "大学" Or _
@@ -454,9 +455,9 @@ Partial Public Class Form1
                 '@ senFirst（一年目）＝Int(@学校教育２．単年度当初＋次年度以降*(@教育マスタの在学年数-1）
                 senFirst = edu_mstDataTable(0).first_year_money + edu_mstDataTable(0).next_year_money * (edu_mstDataTable(0).school_age - 1)
                 '@ ele_cv1（仮変数）開始年齢
-                ele_cv1 = Math.Ceiling(subeme_chi_edu_ele_school_val2.Text * edu_mstDataTable(0).first_year_money / senFirst)
+                ele_cv1 = Math.Ceiling(ele_school_val * edu_mstDataTable(0).first_year_money / senFirst)
                 '@ ele_cv2（仮変数）終了年齢
-                ele_cv2 = Math.Ceiling(subeme_chi_edu_ele_school_val2.Text * edu_mstDataTable(0).next_year_money / senFirst)
+                ele_cv2 = Math.Ceiling(ele_school_val * edu_mstDataTable(0).next_year_money / senFirst)
             End If
             ' Exponent counter for the yearly increase. It starts at 0, so the current grade's
             ' raised value equals its plain value and each later year adds one factor. Example:
@@ -571,9 +572,9 @@ Partial Public Class Form1
                 ele_val6 = ele_cv2
                 ele_val12 = (1 + rev_IncreaseRate / 100) ^ ele_mnth_age * ele_cv2
             End If
-            ' A blank school status is checked after the grade checks and overwrites all twelve
+            ' A blank or 幼稚園 school status is checked after the grade checks and overwrites all twelve
             ' values they set, filling all six years from the first-year and later-year shares.
-            If subeme_chi_edu_tbl2_2DataTable(0).sch_status_mno = "" Then
+            If subeme_chi_edu_tbl2_2DataTable(0).sch_status_mno = "" Or subeme_chi_edu_tbl2_2DataTable(0).sch_status_mno = "幼稚園" Then
                 ' With no birthday, up_age stays 0 (or -1 after the base-date step below), so the
                 ' exponent starts at 7 or 8.
                 If Not fam_stru_tblDataTable(0).Isfam_birthdayNull Then
