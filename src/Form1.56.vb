@@ -22,6 +22,8 @@ Partial Public Class Form1
         ' This must run before the GetData calls below so that they read back the value just
         ' saved.
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
+        Dim ele_school_val As Double
+        Double.TryParse(subeme_chi_edu_ele_school_val4.Text, ele_school_val)
 
         Dim Eme_chi_edu_table2_4 As moneyDataSet.eme_chi_edu_tbl2_4DataTable = Eme_chi_edu_tbl2_4TableAdapter.GetData(CInt(plan_sel_family_no.Text), CInt(sel_fami_pat_no.Text))
 
@@ -54,15 +56,15 @@ Partial Public Class Form1
                     ' Mid-course, the entered total is spread evenly over the years left. With
                     ' school_age 6 and grade 3 that is 4 years, so 1000 gives 250 a year. Ceiling
                     ' rounds up, so the parts can add up to more than the total.
-                    ele_first_val = Math.Ceiling(subeme_chi_edu_ele_school_val4.Text / (Edu_mst_table(0).school_age - Eme_chi_edu_table2_4(0).sch_status_grade + 1))
+                    ele_first_val = Math.Ceiling(ele_school_val / (Edu_mst_table(0).school_age - Eme_chi_edu_table2_4(0).sch_status_grade + 1))
                     ele_next_val = ele_first_val
                 Else
                     ' Splits the total in proportion to the master first-year and later-year
                     ' costs. With first 100, next 50 and age 6 the sum is 350, so a total of 700
                     ' gives 200 and 100.
                     ele2_val_sum = Edu_mst_table(0).first_year_money + (Edu_mst_table(0).next_year_money * (Edu_mst_table(0).school_age - 1))
-                    ele_first_val = Math.Ceiling(subeme_chi_edu_ele_school_val4.Text * Edu_mst_table(0).first_year_money / ele2_val_sum)
-                    ele_next_val = Math.Ceiling(subeme_chi_edu_ele_school_val4.Text * Edu_mst_table(0).next_year_money / ele2_val_sum)
+                    ele_first_val = Math.Ceiling(ele_school_val * Edu_mst_table(0).first_year_money / ele2_val_sum)
+                    ele_next_val = Math.Ceiling(ele_school_val * Edu_mst_table(0).next_year_money / ele2_val_sum)
                 End If
 
             ElseIf Eme_chi_edu_table2_4(0).sch_status_mno = "大学" Or Eme_chi_edu_table2_4(0).sch_status_mno = "高校" Or Eme_chi_edu_table2_4(0).sch_status_mno = "中学校" Then
@@ -72,8 +74,8 @@ Partial Public Class Form1
             Else
                 ' Any other status, including empty, uses the same proportional split as grade 1.
                 ele2_val_sum = Edu_mst_table(0).first_year_money + (Edu_mst_table(0).next_year_money * (Edu_mst_table(0).school_age - 1))
-                ele_first_val = Math.Ceiling(subeme_chi_edu_ele_school_val4.Text * Edu_mst_table(0).first_year_money / ele2_val_sum)
-                ele_next_val = Math.Ceiling(subeme_chi_edu_ele_school_val4.Text * Edu_mst_table(0).next_year_money / ele2_val_sum)
+                ele_first_val = Math.Ceiling(ele_school_val * Edu_mst_table(0).first_year_money / ele2_val_sum)
+                ele_next_val = Math.Ceiling(ele_school_val * Edu_mst_table(0).next_year_money / ele2_val_sum)
             End If
 
             ' Years from the base date, used as the inflation exponent. The current grade is year
@@ -238,9 +240,9 @@ Partial Public Class Form1
             End If
 
 
-            ' Empty status means the child is not yet in school, so the first grade is pushed into
+            ' An empty or 幼稚園 status means the child is not yet in school, so the first grade is pushed into
             ' the future by the child's school age at the base date.
-            If Eme_chi_edu_table2_4(0).sch_status_mno = "" Then
+            If Eme_chi_edu_table2_4(0).sch_status_mno = "" Or Eme_chi_edu_table2_4(0).sch_status_mno = "幼稚園" Then
                 Dim add1_up As Integer
 
                 Dim year_add_up As Double
