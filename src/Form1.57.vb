@@ -22,6 +22,8 @@ Partial Public Class Form1
         ' below see the amount just entered.
         Eme_chi_edu_tbl2_5BindingSource.EndEdit()
         TableAdapterManager.UpdateAll(MoneyDataSet)
+        Dim ele_school_val As Double
+        Double.TryParse(subeme_chi_edu_ele_school_val5.Text, ele_school_val)
 
         ' Each lookup reads Item(0), so every query needs at least one row for the selected family
         ' and pattern, or an exception is thrown.
@@ -65,15 +67,15 @@ Partial Public Class Form1
                     ' The amount is split evenly over the remaining years and rounded up, so the
                     ' parts can add up to more than the amount. For example, 6 years at grade 3
                     ' gives 4 years, and 400001 / 4 = 100000.25 becomes 100001.
-                    ele_sch_val = Math.Ceiling(subeme_chi_edu_ele_school_val5.Text / (edu_mst_data.Item(0).school_age - eme_chi_edu_tbl2_5_tbl5_sel_row.Item(0).sch_status_grade + 1))
+                    ele_sch_val = Math.Ceiling(ele_school_val / (edu_mst_data.Item(0).school_age - eme_chi_edu_tbl2_5_tbl5_sel_row.Item(0).sch_status_grade + 1))
                     ele_sch_val1 = ele_sch_val
                 Else
                     ' The first year is weighted apart from the rest. For example, with first 150,
                     ' next 100 and 6 years, the weight is 650, so 650000 splits into 150000 and
                     ' then 100000 a year.
                     tmp_grade_up = edu_mst_data.Item(0).first_year_money + edu_mst_data.Item(0).next_year_money * (edu_mst_data.Item(0).school_age - 1)
-                    ele_sch_val = Math.Ceiling(subeme_chi_edu_ele_school_val5.Text * edu_mst_data.Item(0).first_year_money / tmp_grade_up)
-                    ele_sch_val1 = Math.Ceiling(subeme_chi_edu_ele_school_val5.Text * edu_mst_data.Item(0).next_year_money / tmp_grade_up)
+                    ele_sch_val = Math.Ceiling(ele_school_val * edu_mst_data.Item(0).first_year_money / tmp_grade_up)
+                    ele_sch_val1 = Math.Ceiling(ele_school_val * edu_mst_data.Item(0).next_year_money / tmp_grade_up)
                 End If
             ElseIf eme_chi_edu_tbl2_5_tbl5_sel_row.Item(0).sch_status_mno = "大学" Or eme_chi_edu_tbl2_5_tbl5_sel_row.Item(0).sch_status_mno = "高校" _
                 Or eme_chi_edu_tbl2_5_tbl5_sel_row.Item(0).sch_status_mno = "中学校" Then
@@ -83,8 +85,8 @@ Partial Public Class Form1
             Else
                 ' Any other status, including empty, uses the same weighted split as grade 1.
                 tmp_grade_up = edu_mst_data.Item(0).first_year_money + edu_mst_data.Item(0).next_year_money * (edu_mst_data.Item(0).school_age - 1)
-                ele_sch_val = Math.Ceiling(subeme_chi_edu_ele_school_val5.Text * edu_mst_data.Item(0).first_year_money / tmp_grade_up)
-                ele_sch_val1 = Math.Ceiling(subeme_chi_edu_ele_school_val5.Text * edu_mst_data.Item(0).next_year_money / tmp_grade_up)
+                ele_sch_val = Math.Ceiling(ele_school_val * edu_mst_data.Item(0).first_year_money / tmp_grade_up)
+                ele_sch_val1 = Math.Ceiling(ele_school_val * edu_mst_data.Item(0).next_year_money / tmp_grade_up)
             End If
 
             ' i is the number of years ahead, used as the increase exponent. The current grade
