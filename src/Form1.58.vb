@@ -16,8 +16,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Runs after the elementary-school cost box is left. It saves the entry, spreads the cost over
     ''' the six elementary years, raises each year by the education increase rate, stores both sets
-    ''' and refreshes the child's totals. The box text is converted to a number implicitly, so
-    ''' non-numeric text throws.
+    ''' and refreshes the child's totals.
     ''' </summary>
     Private Sub subeme_chi_edu_ele_school_val6_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles subeme_chi_edu_ele_school_val6.Validated
         Dim edu_dt As moneyDataSet.eme_chi_edu_tbl2_6DataTable
@@ -52,6 +51,8 @@ Partial Public Class Form1
         ' Saving must come before the reads below, or they would return the row without the value
         ' just typed.
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
+        Dim ele_school_val As Double
+        Double.TryParse(subeme_chi_edu_ele_school_val6.Text, ele_school_val)
 
         'データセットの更新
         edu_dt = Me.Eme_chi_edu_tbl2_6TableAdapter.GetData(CType(plan_sel_family_no.Text, Integer), CType(sel_fami_pat_no.Text, Integer))
@@ -80,7 +81,7 @@ Partial Public Class Form1
                     ' years, rounded up. For example, 300000 at grade 4 of a 6-year school is
                     ' split over 3 years, giving 100000 a year. Rounding up can make the years sum
                     ' to more than the entry.
-                    ele_educost_ave = Ceiling(subeme_chi_edu_ele_school_val6.Text / (edu_dt3(0).school_age - edu_dt(0).sch_status_grade + 1))
+                    ele_educost_ave = Ceiling(ele_school_val / (edu_dt3(0).school_age - edu_dt(0).sch_status_grade + 1))
                     ele_educost_first = ele_educost_ave
                     ele_educost_next = ele_educost_ave
 
@@ -89,8 +90,8 @@ Partial Public Class Form1
                     ' over 6 years give sya = 350. An entry of 700000 then gives 200000 for the
                     ' first year and 100000 for each later year.
                     sya = edu_dt3(0).first_year_money + edu_dt3(0).next_year_money * (edu_dt3(0).school_age - 1)
-                    ele_educost_first = Ceiling((subeme_chi_edu_ele_school_val6.Text * edu_dt3(0).first_year_money) / sya)
-                    ele_educost_next = Ceiling((subeme_chi_edu_ele_school_val6.Text * edu_dt3(0).next_year_money) / sya)
+                    ele_educost_first = Ceiling((ele_school_val * edu_dt3(0).first_year_money) / sya)
+                    ele_educost_next = Ceiling((ele_school_val * edu_dt3(0).next_year_money) / sya)
 
                 End If
             ElseIf edu_dt(0).sch_status_mno = "大学" Or edu_dt(0).sch_status_mno = "高校" Or edu_dt(0).sch_status_mno = "中学校" Then
@@ -102,8 +103,8 @@ Partial Public Class Form1
 
             Else
                 sya = edu_dt3(0).first_year_money + edu_dt3(0).next_year_money * (edu_dt3(0).school_age - 1)
-                ele_educost_first = Ceiling((subeme_chi_edu_ele_school_val6.Text * edu_dt3(0).first_year_money) / sya)
-                ele_educost_next = Ceiling((subeme_chi_edu_ele_school_val6.Text * edu_dt3(0).next_year_money) / sya)
+                ele_educost_first = Ceiling((ele_school_val * edu_dt3(0).first_year_money) / sya)
+                ele_educost_next = Ceiling((ele_school_val * edu_dt3(0).next_year_money) / sya)
 
             End If
             Dim nnn As Double
@@ -233,9 +234,9 @@ Partial Public Class Form1
                 val12 = ((1 + (ed / 100)) ^ nnn) * ele_educost_next
             End If
 
-            ' With no status set, the child has not started school. This block overwrites all
+            ' With no status set, or 幼稚園, the child has not started school. This block overwrites all
             ' twelve values, and the exponent starts at the years left until first grade.
-            If edu_dt(0).sch_status_mno = "" Then
+            If edu_dt(0).sch_status_mno = "" Or edu_dt(0).sch_status_mno = "幼稚園" Then
 
                 ' Without a birthday, fam_age stays 0 before the base-date adjustment.
                 If fam_stru_dt(0).Isfam_birthdayNull = False Then
