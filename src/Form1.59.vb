@@ -179,10 +179,10 @@ Partial Public Class Form1
                 ele6_val = nex_up_val
                 ele6_upval = nex_up_val * (1 + up_per / 100) ^ ch_idd
             End If
-            ' This runs after the grade blocks and overrides them when sch_status_mno is "". The
+            ' This runs after the grade blocks and overrides them when sch_status_mno is "" or 幼稚園. The
             ' age comes from the year difference, adjusted for birthdays and base dates that fall
             ' on or before April 1.
-            If eme_chi_edu_tbl1(0).sch_status_mno = "" Then
+            If eme_chi_edu_tbl1(0).sch_status_mno = "" Or eme_chi_edu_tbl1(0).sch_status_mno = "幼稚園" Then
                 Dim r_l, s1p() As String
                 ' If the birthday is null, the age stays 0 apart from the base-date adjustment.
                 If Not fam_stru_tbl(0).Isfam_birthdayNull = True Then
