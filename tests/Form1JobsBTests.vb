@@ -370,6 +370,26 @@ Public Class Form1JobsBTests
     End Sub
 
     <Fact>
+    Public Sub J26_scenario_education_cost_of_a_kindergarten_child_starts_at_school_entry()
+        AddChild(2, "山田 一郎", "子供１", "2019/06/10", 4)
+        Exec("UPDATE increase_budget_pay_tbl SET education_up_per = 2 WHERE family_no = 1 AND fami_pat_no = 1")
+        Dim f = OpenForm1()
+        EnterAge(f, 1, "4")
+        f.Dispose()
+        '幼稚園（年中）の子：学年の欄は小学校の学年ではない
+        Exec("UPDATE eme_chi_edu_tbl SET sch_status_mno = '幼稚園', sch_status_grade = 2 WHERE family_no = 1 AND fami_pat_no = 1 AND child_edu_no = 1")
+        f = OpenForm1()
+        SelectTab(f, f.maineme_child_lifeeve_tab)
+        Type(f.maineme_chi_edu_ele_school_val1, "1200000", f.maineme_chi_edu_mid_school_val1)
+
+        '小学校公立（初年度 350,000、2年目から 320,000 の6年）の割合で分け、入学までの3年分から上がる
+        Dim where As String = " FROM eme_chi_edu_tbl WHERE family_no = 1 AND fami_pat_no = 1 AND emergency_pat_no = 1 AND child_edu_no = 1"
+        Assert.Equal(215385, CInt(Scalar("SELECT ele1_val" & where)))
+        Assert.Equal(CInt(215385 * 1.02 ^ 3), CInt(Scalar("SELECT ele1_upval" & where)))
+        Assert.Equal(196924, CInt(Scalar("SELECT ele2_val" & where)))
+    End Sub
+
+    <Fact>
     Public Sub J24_scenario_house_row_left_without_its_total_keeps_the_add_row()
         Dim f = OpenForm1()
         SelectTab(f, f.subeme_future_lifeeve_tab)
