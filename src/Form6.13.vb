@@ -24,30 +24,29 @@ Partial Public Class Form6
         Dim fam_stru_tblDataTable As moneyDataSet.fam_stru_tblDataTable = Fam_stru_tblTableAdapter.GetDataBy1(CInt(family_no_text.Text), CInt(fami_pat_no_text.Text), child_edu_infoDataTable.Item(0).child_edu_fs_no)
         '入学年に何人いるか計算用
         Dim byou_year_child_count As Double = 0 '入学年に何人いるか計算用'何人がわかる
-        ' Each nonzero preuniN adds N, not 1, so the total runs from 0 to 21. For example, preuni1
-        ' and preuni3 set gives 4.
+        ' Each nonzero preuniN adds one year, so the total runs from 0 to 6. For example, preuni1
+        ' and preuni3 set gives 2.
         If child_edu_infoDataTable.Item(0).preuni1_val <> 0 Then
             byou_year_child_count += 1
         End If
         If child_edu_infoDataTable.Item(0).preuni2_val <> 0 Then
-            byou_year_child_count = byou_year_child_count + 2
+            byou_year_child_count = byou_year_child_count + 1
         End If
         If child_edu_infoDataTable.Item(0).preuni3_val <> 0 Then
-            byou_year_child_count = byou_year_child_count + 3
+            byou_year_child_count = byou_year_child_count + 1
         End If
         If child_edu_infoDataTable.Item(0).preuni4_val <> 0 Then
-            byou_year_child_count = byou_year_child_count + 4
+            byou_year_child_count = byou_year_child_count + 1
         End If
         If child_edu_infoDataTable.Item(0).preuni5_val <> 0 Then
-            byou_year_child_count = byou_year_child_count + 5
+            byou_year_child_count = byou_year_child_count + 1
         End If
         If child_edu_infoDataTable.Item(0).preuni6_val <> 0 Then
-            byou_year_child_count = byou_year_child_count + 6
+            byou_year_child_count = byou_year_child_count + 1
         End If
 
-        ' The value is read from the text box, so it must parse as a number. CInt also rounds any
-        ' fraction.
-        Dim each_edu_val_1 As Integer = CInt(uni3_val_text.Text)
+        ' The value is read from the text box. An empty box counts as 0.
+        Dim each_edu_val_1 As Integer = box_val(uni3_val_text)
         Dim each_edu_upval_1 As Integer
         ' Number of years to inflate over. Example: age 10 and a total of 0 gives 23 + 0 - 10 - 4
         ' = 9.
@@ -62,9 +61,8 @@ Partial Public Class Form6
         ' tables read above do not yet hold the new figure.
         Child_edu_tblTableAdapter.uni3_upval_up(each_edu_upval_1, CInt(family_no_text.Text), CInt(fami_pat_no_text.Text), child_edu_infoDataTable.Item(0).child_edu_no)
 
-        ' All six boxes must hold numbers. Empty text makes CInt throw, which skips the rest of
-        ' the handler but leaves the earlier writes in place.
-        uni_all_val.Text = CInt(uni1_val_text.Text) + CInt(uni2_val_text.Text) + CInt(uni3_val_text.Text) + CInt(uni4_val_text.Text) + CInt(uni5_val_text.Text) + CInt(uni6_val_text.Text)
+        ' An empty box among the six counts as 0.
+        uni_all_val.Text = box_val(uni1_val_text) + box_val(uni2_val_text) + box_val(uni3_val_text) + box_val(uni4_val_text) + box_val(uni5_val_text) + box_val(uni6_val_text)
         Child_edu_tblTableAdapter.univ_school_val_up(CInt(uni_all_val.Text), CInt(family_no_text.Text), CInt(fami_pat_no_text.Text), child_edu_infoDataTable.Item(0).child_edu_no)
         Dim all_val As Integer
         Dim all_upval As Integer
@@ -134,28 +132,28 @@ Partial Public Class Form6
         Dim fam_stru_tblDataTable As moneyDataSet.fam_stru_tblDataTable = Fam_stru_tblTableAdapter.GetDataBy1(CInt(family_no_text.Text), CInt(fami_pat_no_text.Text), child_edu_infoDataTable.Item(0).child_edu_fs_no)
         '入学年に何人いるか計算用
         Dim byou_year_child_count As Double = 0 '入学年に何人いるか計算用'何人がわかる
-        ' As in year three, each nonzero preuniN adds N, giving 0 to 21.
+        ' As in year three, each nonzero preuniN adds one year, giving 0 to 6.
         If child_edu_infoDataTable.Item(0).preuni1_val <> 0 Then
             byou_year_child_count += 1
         End If
         If child_edu_infoDataTable.Item(0).preuni2_val <> 0 Then
-            byou_year_child_count = byou_year_child_count + 2
+            byou_year_child_count = byou_year_child_count + 1
         End If
         If child_edu_infoDataTable.Item(0).preuni3_val <> 0 Then
-            byou_year_child_count = byou_year_child_count + 3
+            byou_year_child_count = byou_year_child_count + 1
         End If
         If child_edu_infoDataTable.Item(0).preuni4_val <> 0 Then
-            byou_year_child_count = byou_year_child_count + 4
+            byou_year_child_count = byou_year_child_count + 1
         End If
         If child_edu_infoDataTable.Item(0).preuni5_val <> 0 Then
-            byou_year_child_count = byou_year_child_count + 5
+            byou_year_child_count = byou_year_child_count + 1
         End If
         If child_edu_infoDataTable.Item(0).preuni6_val <> 0 Then
-            byou_year_child_count = byou_year_child_count + 6
+            byou_year_child_count = byou_year_child_count + 1
         End If
 
 
-        Dim each_edu_val_1 As Integer = CInt(uni4_val_text.Text)
+        Dim each_edu_val_1 As Integer = box_val(uni4_val_text)
         Dim each_edu_upval_1 As Integer
         ' One year later than year three, so the offset is 3 instead of 4. Example: age 10 and a
         ' total of 0 gives 23 + 0 - 10 - 3 = 10 years.
@@ -166,9 +164,8 @@ Partial Public Class Form6
         ' Direct database write. The re-read below is what lets the totals see it.
         Child_edu_tblTableAdapter.uni4_upval_up(each_edu_upval_1, CInt(family_no_text.Text), CInt(fami_pat_no_text.Text), child_edu_infoDataTable.Item(0).child_edu_no)
 
-        ' All six boxes must hold numbers, or CInt throws after the year-four write has already
-        ' been made.
-        uni_all_val.Text = CInt(uni1_val_text.Text) + CInt(uni2_val_text.Text) + CInt(uni3_val_text.Text) + CInt(uni4_val_text.Text) + CInt(uni5_val_text.Text) + CInt(uni6_val_text.Text)
+        ' An empty box among the six counts as 0.
+        uni_all_val.Text = box_val(uni1_val_text) + box_val(uni2_val_text) + box_val(uni3_val_text) + box_val(uni4_val_text) + box_val(uni5_val_text) + box_val(uni6_val_text)
         Child_edu_tblTableAdapter.univ_school_val_up(CInt(uni_all_val.Text), CInt(family_no_text.Text), CInt(fami_pat_no_text.Text), child_edu_infoDataTable.Item(0).child_edu_no)
         Dim all_val As Integer
         Dim all_upval As Integer
