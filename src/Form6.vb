@@ -50,7 +50,7 @@ Partial Public Class Form6
         Dim fam_stru_tbl As New moneyDataSet.fam_stru_tblDataTable
         fam_stru_tbl = Fam_stru_tblTableAdapter.GetDataBy1(family_no_text.Text, fami_pat_no_text.Text, child_edu_tbl.Item(0).child_edu_fs_no)
 
-        Dim base_kind3_val As Integer = CInt(kind3_val_text.Text)
+        Dim base_kind3_val As Integer = box_val(kind3_val_text)
         ' The number of years until year three falls due is 2 minus the child's age. For a child
         ' aged 0 it is 2. For age 3 it is -1, which makes the factor below shrink the cost
         ' instead.
@@ -62,9 +62,8 @@ Partial Public Class Form6
 
         Child_edu_tblTableAdapter.kind3_upval_up(kind3_upval, family_no_text.Text, fami_pat_no_text.Text, child_edu_tbl.Item(0).child_edu_no)
 
-        ' CInt throws on an empty or non-numeric box, so all six kindergarten boxes must hold
-        ' numbers.
-        kind_all_val.Text = CInt(kind1_val_text.Text) + CInt(kind2_val_text.Text) + CInt(kind3_val_text.Text) + CInt(kind4_val_text.Text) + CInt(kind5_val_text.Text) + CInt(kind6_val_text.Text)
+        ' An empty kindergarten box counts as 0.
+        kind_all_val.Text = box_val(kind1_val_text) + box_val(kind2_val_text) + box_val(kind3_val_text) + box_val(kind4_val_text) + box_val(kind5_val_text) + box_val(kind6_val_text)
         Child_edu_tblTableAdapter.kind_school_val_up(kind_all_val.Text, family_no_text.Text, fami_pat_no_text.Text, child_edu_tbl.Item(0).child_edu_no)
 
         Dim chi_edu_all_val, chi_edu_all_upval As Integer
@@ -152,7 +151,7 @@ Partial Public Class Form6
         fam_stru_tbl = Fam_stru_tblTableAdapter.GetDataBy1(family_no_text.Text, fami_pat_no_text.Text, child_edu_tbl.Item(0).child_edu_fs_no)
 
         ' In this handler base_kind3_val and kind3_upval carry the kind4 value.
-        Dim base_kind3_val As Integer = CInt(kind4_val_text.Text)
+        Dim base_kind3_val As Integer = box_val(kind4_val_text)
         ' The number of years until year four falls due is 3 minus the child's age. Example: age 0
         ' at 2 percent gives 1.02^3 * 100000 = 106120.8, stored as 106121.
         Dim base_year As Integer = 6 - fam_stru_tbl.Item(0).age - 3
@@ -160,8 +159,8 @@ Partial Public Class Form6
 
         Child_edu_tblTableAdapter.kind4_upval_up(kind3_upval, family_no_text.Text, fami_pat_no_text.Text, child_edu_tbl.Item(0).child_edu_no)
 
-        ' Uses the same six boxes as the year-three handler, so any empty box throws here too.
-        kind_all_val.Text = CInt(kind1_val_text.Text) + CInt(kind2_val_text.Text) + CInt(kind3_val_text.Text) + CInt(kind4_val_text.Text) + CInt(kind5_val_text.Text) + CInt(kind6_val_text.Text)
+        ' Uses the same six boxes as the year-three handler.
+        kind_all_val.Text = box_val(kind1_val_text) + box_val(kind2_val_text) + box_val(kind3_val_text) + box_val(kind4_val_text) + box_val(kind5_val_text) + box_val(kind6_val_text)
         Child_edu_tblTableAdapter.kind_school_val_up(kind_all_val.Text, family_no_text.Text, fami_pat_no_text.Text, child_edu_tbl.Item(0).child_edu_no)
 
         Dim chi_edu_all_val, chi_edu_all_upval As Integer
