@@ -23,9 +23,8 @@ Partial Public Class Form6
         Dim update_val As Decimal = up_per_tb(0).education_up_per
 
         Dim t_fs_tb As MoneyDataSet.fam_stru_tblDataTable = Fam_stru_tblTableAdapter.GetDataBy1(family_no_text.Text, fami_pat_no_text.Text, t_flow_tb(0).child_edu_fs_no)
-        ' The text is converted implicitly. An empty or non-numeric box throws before anything but
-        ' the save above is written.
-        Dim cal_val As Integer = kind5_val_text.Text  '現状の収入額
+        ' An empty box counts as 0.
+        Dim cal_val As Integer = box_val(kind5_val_text)  '現状の収入額
         Dim up_val As Integer
         ' Years until this year is paid: 6 - age - 2. A child aged 3 gives 1 year, so 100000 at a
         ' 2 percent rate becomes 100000 * 1.02 = 102000. An age above 4 gives a negative exponent
@@ -37,8 +36,8 @@ Partial Public Class Form6
         ' whole number, with halves going to even.
         up_val = cal_val * ((1 + (update_val / 100)) ^ children)
         Child_edu_tblTableAdapter.kind5_upval_up(up_val, family_no_text.Text, fami_pat_no_text.Text, t_flow_tb(0).child_edu_no)
-        ' All six boxes must hold whole numbers, or CInt throws.
-        kind_all_val.Text = CInt(kind1_val_text.Text) + CInt(kind2_val_text.Text) + CInt(kind3_val_text.Text) + CInt(kind4_val_text.Text) + CInt(kind5_val_text.Text) + CInt(kind6_val_text.Text)
+        ' An empty box among the six counts as 0.
+        kind_all_val.Text = box_val(kind1_val_text) + box_val(kind2_val_text) + box_val(kind3_val_text) + box_val(kind4_val_text) + box_val(kind5_val_text) + box_val(kind6_val_text)
         Child_edu_tblTableAdapter.kind_school_val_up(kind_all_val.Text, family_no_text.Text, fami_pat_no_text.Text, t_flow_tb(0).child_edu_no)
         '総計金額再計算DB更新用
         Dim all_val As Integer
@@ -110,7 +109,7 @@ Partial Public Class Form6
         Dim update_val As Decimal = up_per_tb(0).education_up_per
 
         Dim t_fs_tb As MoneyDataSet.fam_stru_tblDataTable = Fam_stru_tblTableAdapter.GetDataBy1(family_no_text.Text, fami_pat_no_text.Text, t_flow_tb(0).child_edu_fs_no)
-        Dim cal_val As Integer = kind6_val_text.Text  '現状の収入額
+        Dim cal_val As Integer = box_val(kind6_val_text)  '現状の収入額
         Dim up_val As Integer
         ' The offset is 1 instead of 2, so this year lies one year further out. A child aged 3
         ' gives 2 years, and 100000 at 2 percent becomes 100000 * 1.0404 = 104040.
@@ -120,7 +119,7 @@ Partial Public Class Form6
         ' This is rounded to Integer the same way as the fifth year's amount.
         up_val = cal_val * ((1 + (update_val / 100)) ^ children)
         Child_edu_tblTableAdapter.kind6_upval_up(up_val, family_no_text.Text, fami_pat_no_text.Text, t_flow_tb(0).child_edu_no)
-        kind_all_val.Text = CInt(kind1_val_text.Text) + CInt(kind2_val_text.Text) + CInt(kind3_val_text.Text) + CInt(kind4_val_text.Text) + CInt(kind5_val_text.Text) + CInt(kind6_val_text.Text)
+        kind_all_val.Text = box_val(kind1_val_text) + box_val(kind2_val_text) + box_val(kind3_val_text) + box_val(kind4_val_text) + box_val(kind5_val_text) + box_val(kind6_val_text)
         Child_edu_tblTableAdapter.kind_school_val_up(kind_all_val.Text, family_no_text.Text, fami_pat_no_text.Text, t_flow_tb(0).child_edu_no)
         '総計金額再計算DB更新用
         Dim all_val As Integer
