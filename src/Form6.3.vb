@@ -35,7 +35,7 @@ Partial Public Class Form6
         ' inflate.
         fam_stru_tbl_data = Fam_stru_tblTableAdapter.GetDataBy1(CInt(family_no_text.Text), CInt(fami_pat_no_text.Text), child_edu_tbl_data(0).child_edu_fs_no)
         Dim ele1_val As Integer
-        ele1_val = CInt(ele1_val_text.Text)
+        ele1_val = box_val(ele1_val_text)
         Dim ele1_upval As Integer
         Dim year_cnt As Integer
         ' This equals 6 - age. For example, age 3 gives 3 years. Above age 6 the exponent is
@@ -46,9 +46,9 @@ Partial Public Class Form6
         ' 106120.8, stored as 106121.
         ele1_upval = Math.Pow(1 + (lv_ed_up_p / 100), year_cnt) * ele1_val
         Child_edu_tblTableAdapter.ele1_upval_up(ele1_upval, CInt(family_no_text.Text), CInt(fami_pat_no_text.Text), child_edu_tbl_data(0).child_edu_no)
-        ' The school total is summed from the six text boxes, not from the database. An empty or
-        ' non-numeric box makes CInt throw.
-        ele_all_val.Text = CStr(CInt(ele1_val_text.Text) + CInt(ele2_val_text.Text) + CInt(ele3_val_text.Text) + CInt(ele4_val_text.Text) + CInt(ele5_val_text.Text) + CInt(ele6_val_text.Text))
+        ' The school total is summed from the six text boxes, not from the database. An empty box
+        ' counts as 0.
+        ele_all_val.Text = CStr(box_val(ele1_val_text) + box_val(ele2_val_text) + box_val(ele3_val_text) + box_val(ele4_val_text) + box_val(ele5_val_text) + box_val(ele6_val_text))
         Child_edu_tblTableAdapter.ele_school_val_up(CInt(ele_all_val.Text), CInt(family_no_text.Text), CInt(fami_pat_no_text.Text), child_edu_tbl_data(0).child_edu_no)
         Dim chi_edu_all_val As Integer
         Dim chi_edu_all_upval As Integer
@@ -118,7 +118,7 @@ Partial Public Class Form6
         Dim fam_stru_tbl_data As moneyDataSet.fam_stru_tblDataTable
         fam_stru_tbl_data = Fam_stru_tblTableAdapter.GetDataBy1(CInt(family_no_text.Text), CInt(fami_pat_no_text.Text), child_edu_tbl_data(0).child_edu_fs_no)
         Dim ele2_val As Integer
-        ele2_val = CInt(ele2_val_text.Text)
+        ele2_val = box_val(ele2_val_text)
         Dim ele2_upval As Integer
         Dim year_cnt As Integer
         ' This equals 7 - age, one year more than the first year. For example, age 3 gives 4
@@ -128,9 +128,9 @@ Partial Public Class Form6
         ' 108243.
         ele2_upval = Math.Pow(1 + (lv_ed_up_p / 100), year_cnt) * ele2_val
         Child_edu_tblTableAdapter.ele2_upval_up(ele2_upval, CInt(family_no_text.Text), CInt(fami_pat_no_text.Text), child_edu_tbl_data(0).child_edu_no)
-        ' The school total is summed from the six text boxes, not from the database. An empty or
-        ' non-numeric box makes CInt throw.
-        ele_all_val.Text = CStr(CInt(ele1_val_text.Text) + CInt(ele2_val_text.Text) + CInt(ele3_val_text.Text) + CInt(ele4_val_text.Text) + CInt(ele5_val_text.Text) + CInt(ele6_val_text.Text))
+        ' The school total is summed from the six text boxes, not from the database. An empty box
+        ' counts as 0.
+        ele_all_val.Text = CStr(box_val(ele1_val_text) + box_val(ele2_val_text) + box_val(ele3_val_text) + box_val(ele4_val_text) + box_val(ele5_val_text) + box_val(ele6_val_text))
         Child_edu_tblTableAdapter.ele_school_val_up(CInt(ele_all_val.Text), CInt(family_no_text.Text), CInt(fami_pat_no_text.Text), child_edu_tbl_data(0).child_edu_no)
         Dim chi_edu_all_val As Integer
         Dim chi_edu_all_upval As Integer
