@@ -28,7 +28,7 @@ Partial Public Class Form6
 
         Dim fam_stru_dt As moneyDataSet.fam_stru_tblDataTable
         fam_stru_dt = Fam_stru_tblTableAdapter.GetDataBy1(CInt(Me.family_no_text.Text), CInt(Me.fami_pat_no_text.Text), child_dt(0).child_edu_fs_no)
-        Dim eleno3_val As Integer = CInt(Me.ele3_val_text.Text)
+        Dim eleno3_val As Integer = box_val(Me.ele3_val_text)
 
         '-----------------------------------------------------
         Dim eleno3_upval As Integer
@@ -42,9 +42,8 @@ Partial Public Class Form6
 
         Child_edu_tblTableAdapter.ele3_upval_up(eleno3_upval, CInt(Me.family_no_text.Text), CInt(Me.fami_pat_no_text.Text), child_dt(0).child_edu_no)
 
-        ' Every year's box must hold a whole number, because CInt throws on blank or non-numeric
-        ' text.
-        Me.ele_all_val.Text = CInt(Me.ele1_val_text.Text) + CInt(Me.ele2_val_text.Text) + CInt(Me.ele3_val_text.Text) + CInt(Me.ele4_val_text.Text) + CInt(Me.ele5_val_text.Text) + CInt(Me.ele6_val_text.Text)
+        ' A blank year box counts as 0.
+        Me.ele_all_val.Text = box_val(Me.ele1_val_text) + box_val(Me.ele2_val_text) + box_val(Me.ele3_val_text) + box_val(Me.ele4_val_text) + box_val(Me.ele5_val_text) + box_val(Me.ele6_val_text)
         ' The stored school total is read back from the label that was just set.
         Child_edu_tblTableAdapter.ele_school_val_up(CInt(Me.ele_all_val.Text), CInt(Me.family_no_text.Text), CInt(Me.fami_pat_no_text.Text), child_dt(0).child_edu_no)
         '------------------------------------------------------
@@ -122,7 +121,7 @@ Partial Public Class Form6
 
         Dim fam_stru_dt As moneyDataSet.fam_stru_tblDataTable
         fam_stru_dt = Fam_stru_tblTableAdapter.GetDataBy1(CInt(Me.family_no_text.Text), CInt(Me.fami_pat_no_text.Text), child_dt(0).child_edu_fs_no)
-        Dim eleno4_val As Integer = CInt(Me.ele4_val_text.Text)
+        Dim eleno4_val As Integer = box_val(Me.ele4_val_text)
 
         '-----------------------------------------------------
         Dim eleno4_upval As Integer
@@ -133,7 +132,7 @@ Partial Public Class Form6
 
         Child_edu_tblTableAdapter.ele4_upval_up(eleno4_upval, CInt(Me.family_no_text.Text), CInt(Me.fami_pat_no_text.Text), child_dt(0).child_edu_no)
 
-        Me.ele_all_val.Text = CInt(Me.ele1_val_text.Text) + CInt(Me.ele2_val_text.Text) + CInt(Me.ele3_val_text.Text) + CInt(Me.ele4_val_text.Text) + CInt(Me.ele5_val_text.Text) + CInt(Me.ele6_val_text.Text)
+        Me.ele_all_val.Text = box_val(Me.ele1_val_text) + box_val(Me.ele2_val_text) + box_val(Me.ele3_val_text) + box_val(Me.ele4_val_text) + box_val(Me.ele5_val_text) + box_val(Me.ele6_val_text)
         Child_edu_tblTableAdapter.ele_school_val_up(CInt(Me.ele_all_val.Text), CInt(Me.family_no_text.Text), CInt(Me.fami_pat_no_text.Text), child_dt(0).child_edu_no)
         '------------------------------------------------------
         Dim all_val As Integer
