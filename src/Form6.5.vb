@@ -23,9 +23,8 @@ Partial Public Class Form6
         Dim up_val_per As Decimal = dataTable_increase(0).education_up_per
         Dim dataTable_sel_stru As moneyDataSet.fam_stru_tblDataTable ' 定義資料表物件
         dataTable_sel_stru = Me.Fam_stru_tblTableAdapter.GetDataBy1(CInt(family_no_text.Text), CInt(fami_pat_no_text.Text), dataTable_sel(0).child_edu_fs_no) ' 取家庭之家庭成員資料表資料 
-        ' The entry must parse as a whole number. Empty or non-numeric text makes CInt throw
-        ' before anything else is saved.
-        Dim ele5_num As Integer = CInt(ele5_val_text.Text)
+        ' An empty entry counts as 0.
+        Dim ele5_num As Integer = box_val(ele5_val_text)
         Dim ele5_upnum1 As Integer
         ' The exponent is the number of years until the fifth elementary year: 12 minus the
         ' child's age minus 2. For a child aged 6 at 3%, that is 4 years, and 10000 × 1.03^4 =
@@ -37,9 +36,9 @@ Partial Public Class Form6
         ele5_upnum1 = (1 + up_val_per / 100) ^ up_flag5 * ele5_num
         Me.Child_edu_tblTableAdapter.ele5_upval_up(ele5_upnum1, family_no_text.Text, fami_pat_no_text.Text, dataTable_sel(0).child_edu_no)
 
-        ' The school total comes from the six on-screen entries, not the database, so all six
-        ' boxes must hold numbers.
-        ele_all_val.Text = CInt(ele1_val_text.Text) + CInt(ele2_val_text.Text) + CInt(ele3_val_text.Text) + CInt(ele4_val_text.Text) + CInt(ele5_val_text.Text) + CInt(ele6_val_text.Text)
+        ' The school total comes from the six on-screen entries, not the database. An empty box
+        ' counts as 0.
+        ele_all_val.Text = box_val(ele1_val_text) + box_val(ele2_val_text) + box_val(ele3_val_text) + box_val(ele4_val_text) + box_val(ele5_val_text) + box_val(ele6_val_text)
         Me.Child_edu_tblTableAdapter.ele_school_val_up(CInt(ele_all_val.Text), family_no_text.Text, fami_pat_no_text.Text, dataTable_sel(0).child_edu_no)
         Dim all_val As Integer
         Dim upall_val As Integer
@@ -109,7 +108,7 @@ Partial Public Class Form6
         Dim up_val_per As Decimal = dataTable_increase(0).education_up_per
         Dim dataTable_sel_stru As moneyDataSet.fam_stru_tblDataTable ' 定義資料表物件
         dataTable_sel_stru = Me.Fam_stru_tblTableAdapter.GetDataBy1(CInt(family_no_text.Text), CInt(fami_pat_no_text.Text), dataTable_sel(0).child_edu_fs_no) ' 取家庭之家庭成員資料表資料 
-        Dim ele6_num As Integer = CInt(ele6_val_text.Text)
+        Dim ele6_num As Integer = box_val(ele6_val_text)
         Dim ele6_upnum1 As Integer
         ' Year six is one year later than year five, so its exponent is one larger: 12 − age − 1.
         ' For age 6 at 3%, 10000 × 1.03^5 = 11592.74, stored as 11593.
@@ -118,7 +117,7 @@ Partial Public Class Form6
         ' gives a negative exponent, which shrinks the cost.
         ele6_upnum1 = (1 + up_val_per / 100) ^ up_flag6 * ele6_num
         Me.Child_edu_tblTableAdapter.ele6_upval_up(ele6_upnum1, family_no_text.Text, fami_pat_no_text.Text, dataTable_sel(0).child_edu_no)
-        ele_all_val.Text = CInt(ele1_val_text.Text) + CInt(ele2_val_text.Text) + CInt(ele3_val_text.Text) + CInt(ele4_val_text.Text) + CInt(ele5_val_text.Text) + CInt(ele6_val_text.Text)
+        ele_all_val.Text = box_val(ele1_val_text) + box_val(ele2_val_text) + box_val(ele3_val_text) + box_val(ele4_val_text) + box_val(ele5_val_text) + box_val(ele6_val_text)
         Me.Child_edu_tblTableAdapter.ele_school_val_up(CInt(ele_all_val.Text), family_no_text.Text, fami_pat_no_text.Text, dataTable_sel(0).child_edu_no)
         Dim all_val As Integer
         Dim upall_val As Integer
