@@ -28,7 +28,7 @@ Partial Public Class Form6
         Dim up As Decimal = Increase_budget_pay_tbl_tbl(0).education_up_per
 
         Dim Fam_stru_tbl_tbl = Fam_stru_tblTableAdapter.GetDataBy1(CInt(family_no_text.Text), CInt(fami_pat_no_text.Text), Child_edu_tbl_tbl(0).child_edu_fs_no)
-        Dim now1 As Integer = CInt(mid1_val_text.Text)
+        Dim now1 As Integer = box_val(mid1_val_text)
         Dim result1 As Integer
         Dim num1 As Integer
         ' The exponent is the number of years of inflation applied to this year's cost. It shrinks
@@ -42,9 +42,8 @@ Partial Public Class Form6
         result1 = CInt((1 + up / 100) ^ num1 * now1)
         Child_edu_tblTableAdapter.mid1_upval_up(result1, CInt(family_no_text.Text), CInt(fami_pat_no_text.Text), Child_edu_tbl_tbl(0).child_edu_no)
 
-        ' CInt throws on an empty or non-numeric box, so all three middle-school boxes must hold
-        ' numbers before any of them is validated.
-        mid_all_val.Text = CInt(mid1_val_text.Text) + CInt(mid2_val_text.Text) + CInt(mid3_val_text.Text)
+        ' An empty middle-school box counts as 0.
+        mid_all_val.Text = box_val(mid1_val_text) + box_val(mid2_val_text) + box_val(mid3_val_text)
         Child_edu_tblTableAdapter.mid_school_val_up(CInt(mid_all_val.Text), CInt(Me.family_no_text.Text), CInt(fami_pat_no_text.Text), Child_edu_tbl_tbl(0).child_edu_no)
         Dim result3 As Integer
         Dim result3_2 As Integer
@@ -117,7 +116,7 @@ Partial Public Class Form6
         Dim Fam_stru_tbl_tbl = Fam_stru_tblTableAdapter.GetDataBy1(CInt(family_no_text.Text), CInt(fami_pat_no_text.Text), Child_edu_tbl_tbl(0).child_edu_fs_no)
 
 
-        Dim now1 As Integer = CInt(mid2_val_text.Text)
+        Dim now1 As Integer = box_val(mid2_val_text)
         Dim result1 As Integer
         Dim num2 As Integer
         ' One year less than mid1. For example, age 8 gives 15 - 8 - 2 = 5, so 100000 at 3%
@@ -127,7 +126,7 @@ Partial Public Class Form6
         Child_edu_tblTableAdapter.mid2_upval_up(result1, CInt(family_no_text.Text), CInt(fami_pat_no_text.Text), Child_edu_tbl_tbl(0).child_edu_no)
 
         ' The stage total is rebuilt from all three boxes, not only the one just edited.
-        mid_all_val.Text = CInt(mid1_val_text.Text) + CInt(mid2_val_text.Text) + CInt(mid3_val_text.Text)
+        mid_all_val.Text = box_val(mid1_val_text) + box_val(mid2_val_text) + box_val(mid3_val_text)
         Child_edu_tblTableAdapter.mid_school_val_up(CInt(mid_all_val.Text), CInt(Me.family_no_text.Text), CInt(fami_pat_no_text.Text), Child_edu_tbl_tbl(0).child_edu_no)
         Dim result3 As Integer
         Dim result3_2 As Integer
