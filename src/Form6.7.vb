@@ -40,9 +40,8 @@ Partial Public Class Form6
         ' The child is taken from the first child_edu row returned for this family, pattern and
         ' education type. The later updates use that row's child_edu_no.
         fam_str_age_data = Me.Fam_stru_tblTableAdapter.GetDataBy1(family_no_text.Text, fami_pat_no_text.Text, child_edu_tbl_fs_no_data(0).child_edu_fs_no)
-        ' This conversion throws on an empty or non-numeric box. A fractional entry is rounded to
-        ' a whole amount.
-        paraMid_all_val = mid3_val_text.Text
+        ' An empty box counts as 0. A fractional entry is rounded to a whole amount.
+        paraMid_all_val = box_val(mid3_val_text)
         ' Counts the years from the child's current age until the third middle-school year, at age
         ' 14. For example, age 10 gives 15 - 10 - 1 = 4. An age above 14 makes this negative,
         ' which shrinks the cost instead of growing it.
@@ -54,9 +53,8 @@ Partial Public Class Form6
         fin_cal = (1 + edu_periodic_pay / 100) ^ fs_age * paraMid_all_val
         Me.Child_edu_tblTableAdapter.mid3_upval_up(fin_cal, family_no_text.Text, fami_pat_no_text.Text, child_edu_tbl_fs_no_data(0).child_edu_no)
 
-        ' Rebuilds the middle-school subtotal from all three boxes, so none of them may be empty
-        ' when this runs.
-        mid_all_val.Text = CInt(mid1_val_text.Text) + CInt(mid2_val_text.Text) + CInt(mid3_val_text.Text)
+        ' Rebuilds the middle-school subtotal from all three boxes. An empty one counts as 0.
+        mid_all_val.Text = box_val(mid1_val_text) + box_val(mid2_val_text) + box_val(mid3_val_text)
         Me.Child_edu_tblTableAdapter.mid_school_val_up(mid_all_val.Text, family_no_text.Text, fami_pat_no_text.Text, child_edu_tbl_fs_no_data(0).child_edu_no)
 
         Dim cc1 As Integer
@@ -149,7 +147,7 @@ Partial Public Class Form6
         increase_budget_pay_tbl_edu_periodic_pay_data = Me.Increase_budget_pay_tblTableAdapter.GetData(family_no_text.Text, fami_pat_no_text.Text)
         edu_periodic_pay = increase_budget_pay_tbl_edu_periodic_pay_data(0).education_up_per
         fam_str_age_data = Me.Fam_stru_tblTableAdapter.GetDataBy1(family_no_text.Text, fami_pat_no_text.Text, child_edu_tbl_fs_no_data(0).child_edu_fs_no)
-        paraHigh_all_val = high1_val_text.Text
+        paraHigh_all_val = box_val(high1_val_text)
         ' Counts the years until the first high-school year, at age 15. For example, age 10 gives
         ' 18 - 10 - 3 = 5. An age above 15 makes this negative.
         fs_age = 18 - fam_str_age_data(0).age - 3
@@ -158,8 +156,8 @@ Partial Public Class Form6
         fin_cal = (1 + edu_periodic_pay / 100) ^ fs_age * paraHigh_all_val
         Me.Child_edu_tblTableAdapter.high1_upval_up(fin_cal, family_no_text.Text, fami_pat_no_text.Text, child_edu_tbl_fs_no_data(0).child_edu_no)
 
-        ' An empty high-school box throws here.
-        high_all_val.Text = CInt(high1_val_text.Text) + CInt(high2_val_text.Text) + CInt(high3_val_text.Text)
+        ' An empty high-school box counts as 0.
+        high_all_val.Text = box_val(high1_val_text) + box_val(high2_val_text) + box_val(high3_val_text)
         Me.Child_edu_tblTableAdapter.high_school_val_up(high_all_val.Text, family_no_text.Text, fami_pat_no_text.Text, child_edu_tbl_fs_no_data(0).child_edu_no)
 
         Dim cc1 As Integer
