@@ -20,7 +20,7 @@ Partial Public Class Form6
         ' means 3 % a year.
         Dim edu_up_per As Decimal = inc_pay_tbl(0).education_up_per
         Dim fam_stru_tbl As MONEY_BALANCE_PLANNING.moneyDataSet.fam_stru_tblDataTable = Fam_stru_tblTableAdapter.GetDataBy1(CInt(family_no_text.Text), CInt(fami_pat_no_text.Text), chi_edu_tbl(0).child_edu_fs_no)
-        Dim cur_val As Integer = CInt(high2_val_text.Text)
+        Dim cur_val As Integer = box_val(high2_val_text)
         Dim up_val As Integer
         ' The exponent counts the years until this tuition is paid. The child is taken to reach 18
         ' after the third year, so the second year is two years earlier. For example, with age 10
@@ -32,9 +32,8 @@ Partial Public Class Form6
         up_val = CInt((1 + edu_up_per / 100) ^ year_count * cur_val)
         Child_edu_tblTableAdapter.high2_upval_up(up_val, CInt(family_no_text.Text), CInt(fami_pat_no_text.Text), chi_edu_tbl(0).child_edu_no)
 
-        ' Sums the three boxes as shown. An empty or non-numeric box makes CInt throw, and then
-        ' nothing from here on runs.
-        high_all_val.Text = CStr(CInt(high1_val_text.Text) + CInt(high2_val_text.Text) + CInt(high3_val_text.Text))
+        ' Sums the three boxes as shown. An empty box counts as 0.
+        high_all_val.Text = CStr(box_val(high1_val_text) + box_val(high2_val_text) + box_val(high3_val_text))
         ' The high-school total is stored before the overall totals are read back, so the sums
         ' include it.
         Child_edu_tblTableAdapter.high_school_val_up(CInt(high_all_val.Text), CInt(family_no_text.Text), CInt(fami_pat_no_text.Text), chi_edu_tbl(0).child_edu_no)
@@ -111,7 +110,7 @@ Partial Public Class Form6
         Dim inc_pay_tbl As MONEY_BALANCE_PLANNING.moneyDataSet.increase_budget_pay_tblDataTable = Increase_budget_pay_tblTableAdapter.GetData(CInt(family_no_text.Text), CInt(fami_pat_no_text.Text))
         Dim edu_up_per As Decimal = inc_pay_tbl(0).education_up_per
         Dim fam_stru_tbl As MONEY_BALANCE_PLANNING.moneyDataSet.fam_stru_tblDataTable = Fam_stru_tblTableAdapter.GetDataBy1(CInt(family_no_text.Text), CInt(fami_pat_no_text.Text), chi_edu_tbl(0).child_edu_fs_no)
-        Dim cur_val As Integer = CInt(high3_val_text.Text)
+        Dim cur_val As Integer = box_val(high3_val_text)
         Dim up_val As Integer
         ' Same projection as the second year, but one year later, so only 1 is subtracted. With
         ' age 10 and an increase of 3, year_count is 7 and 500000 becomes 614937.
@@ -119,7 +118,7 @@ Partial Public Class Form6
         up_val = CInt((1 + edu_up_per / 100) ^ year_count * cur_val)
         Child_edu_tblTableAdapter.high3_upval_up(up_val, CInt(family_no_text.Text), CInt(fami_pat_no_text.Text), chi_edu_tbl(0).child_edu_no)
 
-        high_all_val.Text = CStr(CInt(high1_val_text.Text) + CInt(high2_val_text.Text) + CInt(high3_val_text.Text))
+        high_all_val.Text = CStr(box_val(high1_val_text) + box_val(high2_val_text) + box_val(high3_val_text))
         Child_edu_tblTableAdapter.high_school_val_up(CInt(high_all_val.Text), CInt(family_no_text.Text), CInt(fami_pat_no_text.Text), chi_edu_tbl(0).child_edu_no)
 
         Dim all_val, all_upval As Integer
