@@ -40,7 +40,7 @@ Partial Public Class Form6
         Dim Fam_stru_tbl_sel_Table As moneyDataSet.fam_stru_tblDataTable = Fam_stru_tblTableAdapter.GetDataBy1(CInt(family_no_text.Text), CInt(fami_pat_no_text.Text), Child_edu_sel_Table(0).child_edu_fs_no)
 
         Dim preuni_val As Integer
-        preuni_val = CInt(preuni1_val_text.Text)
+        preuni_val = box_val(preuni1_val_text)
 
         Dim nen_kei As Integer
         Dim cnt As Integer
@@ -58,9 +58,8 @@ Partial Public Class Form6
         ' the table is refilled further down.
         Child_edu_tblTableAdapter.preuni1_upval_up(nen_kei, CInt(family_no_text.Text), CInt(fami_pat_no_text.Text), Child_edu_sel_Table(0).child_edu_no)
 
-        ' All six boxes must hold whole numbers. An empty or non-numeric box makes CInt throw,
-        ' stopping the handler after the projected value has already been saved.
-        preuni_all_val.Text = CInt(preuni1_val_text.Text) + CInt(preuni2_val_text.Text) + CInt(preuni3_val_text.Text) + CInt(preuni4_val_text.Text) + CInt(preuni5_val_text.Text) + CInt(preuni6_val_text.Text)
+        ' An empty box among the six counts as 0.
+        preuni_all_val.Text = box_val(preuni1_val_text) + box_val(preuni2_val_text) + box_val(preuni3_val_text) + box_val(preuni4_val_text) + box_val(preuni5_val_text) + box_val(preuni6_val_text)
 
         ' The stored school total adds the entered costs, not the projected ones.
         Child_edu_tblTableAdapter.preuni_school_val_up(CInt(preuni_all_val.Text), CInt(family_no_text.Text), CInt(fami_pat_no_text.Text), Child_edu_sel_Table(0).child_edu_no)
@@ -141,7 +140,7 @@ Partial Public Class Form6
         Dim Fam_stru_tbl_sel_Table As moneyDataSet.fam_stru_tblDataTable = Fam_stru_tblTableAdapter.GetDataBy1(CInt(family_no_text.Text), CInt(fami_pat_no_text.Text), Child_edu_sel_Table(0).child_edu_fs_no)
 
         Dim preuni_val As Integer
-        preuni_val = CInt(preuni2_val_text.Text)
+        preuni_val = box_val(preuni2_val_text)
 
         Dim nen_kei As Integer
         Dim cnt As Integer
@@ -154,7 +153,7 @@ Partial Public Class Form6
 
         Child_edu_tblTableAdapter.preuni2_upval_up(nen_kei, CInt(family_no_text.Text), CInt(fami_pat_no_text.Text), Child_edu_sel_Table(0).child_edu_no)
 
-        preuni_all_val.Text = CInt(preuni1_val_text.Text) + CInt(preuni2_val_text.Text) + CInt(preuni3_val_text.Text) + CInt(preuni4_val_text.Text) + CInt(preuni5_val_text.Text) + CInt(preuni6_val_text.Text)
+        preuni_all_val.Text = box_val(preuni1_val_text) + box_val(preuni2_val_text) + box_val(preuni3_val_text) + box_val(preuni4_val_text) + box_val(preuni5_val_text) + box_val(preuni6_val_text)
 
         Child_edu_tblTableAdapter.preuni_school_val_up(CInt(preuni_all_val.Text), CInt(family_no_text.Text), CInt(fami_pat_no_text.Text), Child_edu_sel_Table(0).child_edu_no)
 
