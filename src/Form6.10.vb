@@ -35,7 +35,7 @@ Partial Public Class Form6
         Dim famstru_flags As moneyDataSet.fam_stru_tblDataTable
         famstru_flags = Fam_stru_tblTableAdapter.GetDataBy1(CInt(family_no_text.Text), CInt(fami_pat_no_text.Text), child_edu_flags(0).child_edu_fs_no)
 
-        Dim preuni3_value As Integer = CInt(preuni3_val_text.Text)
+        Dim preuni3_value As Integer = box_val(preuni3_val_text)
         Dim preuni3_upval As Integer
         ' The exponent is 23 minus the child's age minus 4. For age 1 that is 18 years. An age
         ' above 19 makes it negative, which lowers the cost instead of raising it.
@@ -46,9 +46,9 @@ Partial Public Class Form6
         preuni3_upval = (1 + (per_value / 100)) ^ up_year * preuni3_value
         Child_edu_tblTableAdapter.preuni3_upval_up(preuni3_upval, CInt(family_no_text.Text), CInt(fami_pat_no_text.Text), child_edu_flags(0).child_edu_no)
 
-        ' All six boxes must hold numbers, since CInt throws on a blank box. The total passes
-        ' through the label's text and is parsed back on the next line.
-        preuni_all_val.Text = CInt(preuni1_val_text.Text) + CInt(preuni2_val_text.Text) + CInt(preuni3_val_text.Text) + CInt(preuni4_val_text.Text) + CInt(preuni5_val_text.Text) + CInt(preuni6_val_text.Text)
+        ' A blank box counts as 0. The total passes through the label's text and is parsed back
+        ' on the next line.
+        preuni_all_val.Text = box_val(preuni1_val_text) + box_val(preuni2_val_text) + box_val(preuni3_val_text) + box_val(preuni4_val_text) + box_val(preuni5_val_text) + box_val(preuni6_val_text)
         Child_edu_tblTableAdapter.preuni_school_val_up(CInt(preuni_all_val.Text), CInt(family_no_text.Text), CInt(fami_pat_no_text.Text), child_edu_flags(0).child_edu_no)
 
         Dim all_val As Integer             '合計,表示用
@@ -124,7 +124,7 @@ Partial Public Class Form6
         Dim famstru_flags As moneyDataSet.fam_stru_tblDataTable
         famstru_flags = Fam_stru_tblTableAdapter.GetDataBy1(CInt(family_no_text.Text), CInt(fami_pat_no_text.Text), child_edu_flags(0).child_edu_fs_no)
 
-        Dim preuni4_value As Integer = CInt(preuni4_val_text.Text)
+        Dim preuni4_value As Integer = box_val(preuni4_val_text)
         Dim preuni4_upval As Integer
         ' Subtracts 3 where the third field subtracts 4, so this exponent is one year larger. For
         ' age 1 it is 19 years.
@@ -134,7 +134,7 @@ Partial Public Class Form6
         preuni4_upval = (1 + (per_value / 100)) ^ up_year * preuni4_value
         Child_edu_tblTableAdapter.preuni4_upval_up(preuni4_upval, CInt(family_no_text.Text), CInt(fami_pat_no_text.Text), child_edu_flags(0).child_edu_no)
 
-        preuni_all_val.Text = CInt(preuni1_val_text.Text) + CInt(preuni2_val_text.Text) + CInt(preuni3_val_text.Text) + CInt(preuni4_val_text.Text) + CInt(preuni5_val_text.Text) + CInt(preuni6_val_text.Text)
+        preuni_all_val.Text = box_val(preuni1_val_text) + box_val(preuni2_val_text) + box_val(preuni3_val_text) + box_val(preuni4_val_text) + box_val(preuni5_val_text) + box_val(preuni6_val_text)
         Child_edu_tblTableAdapter.preuni_school_val_up(CInt(preuni_all_val.Text), CInt(family_no_text.Text), CInt(fami_pat_no_text.Text), child_edu_flags(0).child_edu_no)
 
         Dim all_val As Integer             '合計,表示用
