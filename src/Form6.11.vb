@@ -17,9 +17,8 @@ Partial Public Class Form6
 
         Dim fam_stru_tbl_data = Fam_stru_tblTableAdapter.GetDataBy1(family_no_text.Text, fami_pat_no_text.Text, child_edu_tbl_data(0).child_edu_fs_no)
         Dim pre_val, up_val As Integer
-        ' The text converts implicitly, so an empty or non-numeric entry throws here before the
-        ' projection is written.
-        pre_val = preuni5_val_text.Text
+        ' An empty entry counts as 0.
+        pre_val = box_val(preuni5_val_text)
         Dim pre_val1 As Integer
         Dim years As Integer
         ' years counts down from 23 less the child's age, two short for slot 5, so slot 6
@@ -32,9 +31,9 @@ Partial Public Class Form6
         Child_edu_tblTableAdapter.preuni5_upval_up(pre_val1, family_no_text.Text, fami_pat_no_text.Text, child_edu_tbl_data(0).child_edu_no)
 
         '----------------------------------以下是合計計算-------------------------------------
-        preuni_all_val.Text = CInt(preuni1_val_text.Text) + CInt(preuni2_val_text.Text) + CInt(preuni3_val_text.Text) + CInt(preuni4_val_text.Text) + CInt(preuni5_val_text.Text) + CInt(preuni6_val_text.Text)
-        ' The total above is summed from the six text boxes, not the database. An empty box makes
-        ' CInt throw before this write.
+        preuni_all_val.Text = box_val(preuni1_val_text) + box_val(preuni2_val_text) + box_val(preuni3_val_text) + box_val(preuni4_val_text) + box_val(preuni5_val_text) + box_val(preuni6_val_text)
+        ' The total above is summed from the six text boxes, not the database. An empty box counts
+        ' as 0.
         Child_edu_tblTableAdapter.preuni_school_val_up(preuni_all_val.Text, family_no_text.Text, fami_pat_no_text.Text, child_edu_tbl_data(0).child_edu_no)
 
         Dim cal1 As Integer
@@ -116,8 +115,8 @@ Partial Public Class Form6
 
         Dim fam_stru_tbl_data = Fam_stru_tblTableAdapter.GetDataBy1(family_no_text.Text, fami_pat_no_text.Text, child_edu_tbl_data(0).child_edu_fs_no)
         Dim pre_val, up_val As Integer
-        ' An empty or non-numeric entry throws here, as in slot 5.
-        pre_val = preuni6_val_text.Text
+        ' An empty entry counts as 0, as in slot 5.
+        pre_val = box_val(preuni6_val_text)
         Dim pre_val1 As Integer
         Dim years As Integer
         ' This is one year less than the preuni5 handler, so slot 6 sits one year later. Age 5
@@ -126,8 +125,8 @@ Partial Public Class Form6
         pre_val1 = pre_val * (1 + educate_up_per / 100) ^ years
         Child_edu_tblTableAdapter.preuni6_upval_up(pre_val1, family_no_text.Text, fami_pat_no_text.Text, child_edu_tbl_data(0).child_edu_no)
         '----------------------------------以下是合計計算-------------------------------------
-        preuni_all_val.Text = CInt(preuni1_val_text.Text) + CInt(preuni2_val_text.Text) + CInt(preuni3_val_text.Text) + CInt(preuni4_val_text.Text) + CInt(preuni5_val_text.Text) + CInt(preuni6_val_text.Text)
-        ' The total is again summed from the text boxes, so all six must hold numbers.
+        preuni_all_val.Text = box_val(preuni1_val_text) + box_val(preuni2_val_text) + box_val(preuni3_val_text) + box_val(preuni4_val_text) + box_val(preuni5_val_text) + box_val(preuni6_val_text)
+        ' The total is again summed from the text boxes.
         Child_edu_tblTableAdapter.preuni_school_val_up(preuni_all_val.Text, family_no_text.Text, fami_pat_no_text.Text, child_edu_tbl_data(0).child_edu_no)
 
 
