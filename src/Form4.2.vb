@@ -80,15 +80,15 @@ Partial Public Class Form4
     End Sub
     ''' <summary>
     ''' This computes the second basic pension from fully paid, half and zero premium months,
-    ''' averaged over the joinable years in months. Empty month boxes count as 0, but pre_mon_base2
-    ''' and join_able_year2 have no fallback and throw FormatException if blank.
+    ''' averaged over the joinable years in months. Empty month boxes and an empty pre_mon_base2
+    ''' count as 0, but join_able_year2 has no fallback and throws FormatException if blank.
     ''' </summary>
     Private Sub calcRetirememtBasicPension2()
 
         Dim r_pre_premium_mon2 As Double
         Dim r_all_premium_mon2, r_half_premium_mon2, r_zero_premium_mon2, r_join_able_year2, r_basic_pension2 As Integer
 
-        r_pre_premium_mon2 = Double.Parse(pre_mon_base2_text.Text)
+        Double.TryParse(pre_mon_base2_text.Text, r_pre_premium_mon2)
         If all_premium_mon2_text.Text <> ("") Then
             r_all_premium_mon2 = CInt(Double.Parse(all_premium_mon2_text.Text))
         Else
@@ -121,8 +121,8 @@ Partial Public Class Form4
 
     End Sub
     ''' <summary>
-    ''' This is the five-band version of the basic pension. Empty month boxes count as 0, but
-    ''' pre_mon_base and join_able_year must be filled.
+    ''' This is the five-band version of the basic pension. Empty month boxes and an empty
+    ''' pre_mon_base count as 0, but join_able_year must be filled.
     ''' </summary>
     Private Sub calcRetirememtBasicPension1()
 
@@ -130,7 +130,7 @@ Partial Public Class Form4
         Dim r_all_premium_mon, r_half_premium_mon, r_zero_premium_mon, _
             r_qua_premium_mon, r_thqua_preminum_mon, r_join_able_year, r_basic_pension As Integer
 
-        r_pre_premium_mon = Double.Parse(pre_mon_base_text.Text)
+        Double.TryParse(pre_mon_base_text.Text, r_pre_premium_mon)
         If all_premium_mon_text.Text <> ("") Then
             r_all_premium_mon = CInt(Double.Parse(all_premium_mon_text.Text))
         Else
