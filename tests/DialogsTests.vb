@@ -102,6 +102,35 @@ Public Class DialogsTests
     End Sub
 
     <Fact>
+    Public Sub J20_Form6_university_year_waits_one_year_per_preuni_year()
+        Exec("INSERT INTO child_edu_tbl (family_no, fami_pat_no, child_edu_no, child_edu_fs_no, kind_school_val, ele_school_val, mid_school_val, high_school_val, preuni_school_val, univ_school_val, all_val, upall_val, " &
+             "kind1_val, kind2_val, kind3_val, kind4_val, kind5_val, kind6_val, ele1_val, ele2_val, ele3_val, ele4_val, ele5_val, ele6_val, mid1_val, mid2_val, mid3_val, high1_val, high2_val, high3_val, " &
+             "preuni1_val, preuni2_val, preuni3_val, preuni4_val, preuni5_val, preuni6_val, uni1_val, uni2_val, uni3_val, uni4_val, uni5_val, uni6_val, " &
+             "kind1_upval, kind2_upval, kind3_upval, kind4_upval, kind5_upval, kind6_upval, ele1_upval, ele2_upval, ele3_upval, ele4_upval, ele5_upval, ele6_upval, mid1_upval, mid2_upval, mid3_upval, high1_upval, high2_upval, high3_upval, " &
+             "preuni1_upval, preuni2_upval, preuni3_upval, preuni4_upval, preuni5_upval, preuni6_upval, uni1_upval, uni2_upval, uni3_upval, uni4_upval, uni5_upval, uni6_upval) VALUES (1, 1, 2, '山田 一郎'" & String.Concat(Enumerable.Repeat(", 0", 68)) & ")")
+        '浪人（予備校）2年：大学はその2年あと
+        Exec("UPDATE child_edu_tbl SET preuni1_val = 500000, preuni2_val = 500000 WHERE child_edu_no = 2")
+        Dim f1 = OpenForm1()
+        App.MyProject.Forms.Form6.family_no_text.Text = f1.plan_sel_family_no.Text
+        App.MyProject.Forms.Form6.fami_pat_no_text.Text = f1.sel_fami_pat_no.Text
+        App.MyProject.Forms.Form6.edu_type.Text = 2
+        App.MyProject.Forms.Form6.Show()
+        Dim f6 = App.MyProject.Forms.Form6
+
+        '1歳の子の大学2年目は 18 + 2 - 1 = 19年後、3年目は 20年後、6年目は 23年後
+        f6.uni2_val_text.Text = "1000000"
+        RaiseValidated(f6.uni2_val_text)
+        f6.uni3_val_text.Text = "1000000"
+        RaiseValidated(f6.uni3_val_text)
+        f6.uni6_val_text.Text = "1000000"
+        RaiseValidated(f6.uni6_val_text)
+
+        Assert.Equal(CInt(Math.Pow(1.02, 19) * 1000000), CInt(Scalar("SELECT uni2_upval FROM child_edu_tbl WHERE child_edu_no = 2")))
+        Assert.Equal(CInt(Math.Pow(1.02, 20) * 1000000), CInt(Scalar("SELECT uni3_upval FROM child_edu_tbl WHERE child_edu_no = 2")))
+        Assert.Equal(CInt(Math.Pow(1.02, 23) * 1000000), CInt(Scalar("SELECT uni6_upval FROM child_edu_tbl WHERE child_edu_no = 2")))
+    End Sub
+
+    <Fact>
     Public Sub J26_Form8_scenario_year_cost_is_stored_and_Form1_total_follows()
         Exec("INSERT INTO eme_chi_edu_tbl (family_no, fami_pat_no, emergency_pat_no, child_edu_no, child_edu_fs_no, kind_school_val, ele_school_val, mid_school_val, high_school_val, preuni_school_val, univ_school_val, all_val, upall_val, " &
              "kind1_val, kind2_val, kind3_val, kind4_val, kind5_val, kind6_val, ele1_val, ele2_val, ele3_val, ele4_val, ele5_val, ele6_val, mid1_val, mid2_val, mid3_val, high1_val, high2_val, high3_val, " &
