@@ -47,6 +47,8 @@ Partial Public Class Form1
 
         '教育期間の比率で計算で３分した場合
         Dim ele_sch_val8_y1, ele_sch_val8_y2, ele_sch_val8_ysum As Double
+        Dim input_val As Double
+        Double.TryParse(subeme_chi_edu_ele_school_val8.Text, input_val)
         Dim sch_lab As String
         sch_lab = "小学校" + ele_sch_val8_dt(0).ele_school_mno
         Dim edu_mst_sch_dt As moneyDataSet.edu_mstDataTable
@@ -60,11 +62,10 @@ Partial Public Class Form1
                 '小学生の初任は1年の場合
                 If ele_sch_val8_dt(0).sch_status_grade <> 1 Then
                     ' 学齢期間に分割して計算する　item_money / (学齢カウント - 進学学年　＋　１）
-                    ele_sch_val8_y1 = Math.Ceiling(subeme_chi_edu_ele_school_val8.Text / (CDbl((edu_mst_sch_dt(0).school_age - ele_sch_val8_dt(0).sch_status_grade + 1))))
+                    ele_sch_val8_y1 = Math.Ceiling(input_val / (CDbl((edu_mst_sch_dt(0).school_age - ele_sch_val8_dt(0).sch_status_grade + 1))))
                     ' Past grade 1, the total is spread evenly over the grades left, school_age
                     ' minus grade plus 1. Example: 6 years, grade 4 and 300000 give 100000 for
-                    ' each of the 3 years. The entry text is converted implicitly, so non-numeric
-                    ' text throws.
+                    ' each of the 3 years.
                     ele_sch_val8_y2 = ele_sch_val8_y1
                 Else
                     ' 学齢期間に分割した後、項目の比率で計算する　item_money / (学齢カウント - 進学学年　＋　１）
@@ -75,8 +76,8 @@ Partial Public Class Form1
                     ' next 100000 and school_age 6 give ysum 620000; an entry of 1240000 gives
                     ' 240000 for y1 and 200000 for y2. Ceiling rounds each one up, so the yearly
                     ' amounts can total slightly more than the entry.
-                    ele_sch_val8_y1 = Math.Ceiling(subeme_chi_edu_ele_school_val8.Text * CDbl(edu_mst_sch_dt(0).first_year_money) / ele_sch_val8_ysum)
-                    ele_sch_val8_y2 = Math.Ceiling(subeme_chi_edu_ele_school_val8.Text * CDbl(edu_mst_sch_dt(0).next_year_money) / ele_sch_val8_ysum)
+                    ele_sch_val8_y1 = Math.Ceiling(input_val * CDbl(edu_mst_sch_dt(0).first_year_money) / ele_sch_val8_ysum)
+                    ele_sch_val8_y2 = Math.Ceiling(input_val * CDbl(edu_mst_sch_dt(0).next_year_money) / ele_sch_val8_ysum)
                 End If
             ElseIf ele_sch_val8_dt(0).sch_status_mno = "大学" Or ele_sch_val8_dt(0).sch_status_mno = "高校" Or ele_sch_val8_dt(0).sch_status_mno = "中学校" Then
                 '小学生が初任の場合金額をゼロにする
@@ -93,8 +94,8 @@ Partial Public Class Form1
                 ele_sch_val8_ysum = CDbl((edu_mst_sch_dt(0).first_year_money + edu_mst_sch_dt(0).next_year_money * (edu_mst_sch_dt(0).school_age - 1)))
                 ' No status yet, or one not listed above, so the full course is split by the
                 ' master weights.
-                ele_sch_val8_y1 = Math.Ceiling(subeme_chi_edu_ele_school_val8.Text * CDbl(edu_mst_sch_dt(0).first_year_money) / ele_sch_val8_ysum)
-                ele_sch_val8_y2 = Math.Ceiling(subeme_chi_edu_ele_school_val8.Text * CDbl(edu_mst_sch_dt(0).next_year_money) / ele_sch_val8_ysum)
+                ele_sch_val8_y1 = Math.Ceiling(input_val * CDbl(edu_mst_sch_dt(0).first_year_money) / ele_sch_val8_ysum)
+                ele_sch_val8_y2 = Math.Ceiling(input_val * CDbl(edu_mst_sch_dt(0).next_year_money) / ele_sch_val8_ysum)
             End If
 
             ' Slot yk holds grade 7 minus k, so y6 is grade 1 and y1 is grade 6. Grades before the
@@ -338,6 +339,8 @@ Partial Public Class Form1
 
         '教育期間の比率で計算で３分した場合
         Dim mid_sch_val2_y1, mid_sch_val2_y2, mid_sch_val2_ysum As Double
+        Dim input_val As Double
+        Double.TryParse(subeme_chi_edu_mid_school_val2.Text, input_val)
         Dim sch_lab As String
         sch_lab = "中学校" + mid_sch_val2_dt(0).mid_school_mno
         Dim edu_mst_sch_dt As moneyDataSet.edu_mstDataTable
@@ -349,14 +352,14 @@ Partial Public Class Form1
                 '中学生の初任は1年の場合
                 If mid_sch_val2_dt(0).sch_status_grade <> 1 Then
                     ' 学齢期間に分割して計算する　item_money / (学齢カウント - 進学学年　＋　１）
-                    mid_sch_val2_y1 = Math.Ceiling(subeme_chi_edu_mid_school_val2.Text / (CDbl((edu_mst_sch_dt(0).school_age - mid_sch_val2_dt(0).sch_status_grade + 1))))
+                    mid_sch_val2_y1 = Math.Ceiling(input_val / (CDbl((edu_mst_sch_dt(0).school_age - mid_sch_val2_dt(0).sch_status_grade + 1))))
                     mid_sch_val2_y2 = mid_sch_val2_y1
                 Else
                     ' 学齢期間に分割した後、項目の比率で計算する　item_money / (学齢カウント - 進学学年　＋　１）
                     ' １，２に分割し比率で計算
                     mid_sch_val2_ysum = CDbl((edu_mst_sch_dt(0).first_year_money + edu_mst_sch_dt(0).next_year_money * (edu_mst_sch_dt(0).school_age - 1)))
-                    mid_sch_val2_y1 = Math.Ceiling(subeme_chi_edu_mid_school_val2.Text * CDbl(edu_mst_sch_dt(0).first_year_money) / mid_sch_val2_ysum)
-                    mid_sch_val2_y2 = Math.Ceiling(subeme_chi_edu_mid_school_val2.Text * CDbl(edu_mst_sch_dt(0).next_year_money) / mid_sch_val2_ysum)
+                    mid_sch_val2_y1 = Math.Ceiling(input_val * CDbl(edu_mst_sch_dt(0).first_year_money) / mid_sch_val2_ysum)
+                    mid_sch_val2_y2 = Math.Ceiling(input_val * CDbl(edu_mst_sch_dt(0).next_year_money) / mid_sch_val2_ysum)
 
 
                 End If
@@ -373,8 +376,8 @@ Partial Public Class Form1
                 ' 学齢期間に分割した後、項目の比率で計算する　item_money / (学齢カウント - 進学学年　＋　１）
                 ' １，２に分割し比率で計算
                 mid_sch_val2_ysum = CDbl((edu_mst_sch_dt(0).first_year_money + edu_mst_sch_dt(0).next_year_money * (edu_mst_sch_dt(0).school_age - 1)))
-                mid_sch_val2_y1 = Math.Ceiling(subeme_chi_edu_mid_school_val2.Text * CDbl(edu_mst_sch_dt(0).first_year_money) / mid_sch_val2_ysum)
-                mid_sch_val2_y2 = Math.Ceiling(subeme_chi_edu_mid_school_val2.Text * CDbl(edu_mst_sch_dt(0).next_year_money) / mid_sch_val2_ysum)
+                mid_sch_val2_y1 = Math.Ceiling(input_val * CDbl(edu_mst_sch_dt(0).first_year_money) / mid_sch_val2_ysum)
+                mid_sch_val2_y2 = Math.Ceiling(input_val * CDbl(edu_mst_sch_dt(0).next_year_money) / mid_sch_val2_ysum)
             End If
 
             Dim mid_base_val2y4, mid_base_val2y5, mid_base_val2y6 As Double
@@ -416,11 +419,11 @@ Partial Public Class Form1
                 next_bval2y4 = (1 + incr_educ_per / 100) ^ n_ * mid_sch_val2_y2
 
             End If
-            ' This block is also taken while the child is in elementary school. sch_status_grade
-            ' then holds the elementary grade and may have fired a block above, so this block must
-            ' stay last to overwrite all three slots. Example: a school-year age of 10 gives a
-            ' start exponent of 3, so grade 1 is grown by three years.
-            If mid_sch_val2_dt(0).sch_status_mno = "" Or mid_sch_val2_dt(0).sch_status_mno = "小学校" Then '初任データの開始と小学校の場合
+            ' This block is also taken while the child is in kindergarten or elementary school.
+            ' sch_status_grade then holds that grade and may have fired a block above, so this
+            ' block must stay last to overwrite all three slots. Example: a school-year age of 10
+            ' gives a start exponent of 3, so grade 1 is grown by three years.
+            If mid_sch_val2_dt(0).sch_status_mno = "" Or mid_sch_val2_dt(0).sch_status_mno = "幼稚園" Or mid_sch_val2_dt(0).sch_status_mno = "小学校" Then '初任データの開始と小学校の場合
 
                 Dim t_day As Double
                 Dim a_year_brith As Double
