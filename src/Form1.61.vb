@@ -47,6 +47,8 @@ Partial Public Class Form1
         '別表の金額を参照する
         Dim moneyDAt, moneyDAt2, moneyDAt3 As Double
         Dim moneyDAt4, moneyDAt5, moneyDAt6, moneyDAt7, moneyDAt8 As Double
+        Dim input_val As Double
+        Double.TryParse(Me.subeme_chi_edu_mid_school_val3.Text, input_val)
         moneyDAt = 0
         moneyDAt2 = 0
         moneyDAt3 = 0
@@ -66,17 +68,16 @@ Partial Public Class Form1
                 ' school_age 3, grade 2 and 300000 entered, each of the two years gets 150000.
                 If eme_chi_edu_tbl2_3DAt.Item(0).sch_status_grade <> 1 Then
                     '入学でない場合
-                    moneyDAt = Math.Ceiling(CDbl(Me.subeme_chi_edu_mid_school_val3.Text) / CDbl(Decimal.Subtract(edu_mstDat.Item(0).school_age, eme_chi_edu_tbl2_3DAt.Item(0).sch_status_grade) + 1))
+                    moneyDAt = Math.Ceiling(input_val / CDbl(Decimal.Subtract(edu_mstDat.Item(0).school_age, eme_chi_edu_tbl2_3DAt.Item(0).sch_status_grade) + 1))
                     moneyDAt2 = moneyDAt
                 Else
                     ' Otherwise the amount is split in the rate table's proportions. With first
                     ' 150, next 100 and school_age 3, the total is 350, so 700 entered gives 300
                     ' for entry and 200 for each later year. Because of rounding up, the yearly
-                    ' amounts can add to slightly more than the entry. Text that is not a number
-                    ' makes CDbl throw.
+                    ' amounts can add to slightly more than the entry.
                     school_pri_year1_money = edu_mstDat.Item(0).first_year_money + edu_mstDat.Item(0).next_year_money * (edu_mstDat.Item(0).school_age - 1)
-                    moneyDAt = Math.Ceiling(CDbl(Me.subeme_chi_edu_mid_school_val3.Text) * edu_mstDat.Item(0).first_year_money / school_pri_year1_money)
-                    moneyDAt2 = Math.Ceiling(CDbl(Me.subeme_chi_edu_mid_school_val3.Text) * edu_mstDat.Item(0).next_year_money / school_pri_year1_money)
+                    moneyDAt = Math.Ceiling(input_val * edu_mstDat.Item(0).first_year_money / school_pri_year1_money)
+                    moneyDAt2 = Math.Ceiling(input_val * edu_mstDat.Item(0).next_year_money / school_pri_year1_money)
                 End If
             ElseIf eme_chi_edu_tbl2_3DAt.Item(0).sch_status_mno = "大学" Or eme_chi_edu_tbl2_3DAt.Item(0).sch_status_mno = "高校" Then
                 ' Already past middle school, so no middle-school cost remains.
@@ -85,8 +86,8 @@ Partial Public Class Form1
             Else
                 Dim school_pri_year1_money As Double
                 school_pri_year1_money = edu_mstDat.Item(0).first_year_money + edu_mstDat.Item(0).next_year_money * (edu_mstDat.Item(0).school_age - 1)
-                moneyDAt = Math.Ceiling(CDbl(Me.subeme_chi_edu_mid_school_val3.Text) * edu_mstDat.Item(0).first_year_money / school_pri_year1_money)
-                moneyDAt2 = Math.Ceiling(CDbl(Me.subeme_chi_edu_mid_school_val3.Text) * edu_mstDat.Item(0).next_year_money / school_pri_year1_money)
+                moneyDAt = Math.Ceiling(input_val * edu_mstDat.Item(0).first_year_money / school_pri_year1_money)
+                moneyDAt2 = Math.Ceiling(input_val * edu_mstDat.Item(0).next_year_money / school_pri_year1_money)
             End If
 
             Dim child_cars_up_per As Decimal
@@ -95,8 +96,8 @@ Partial Public Class Form1
             child_school_year = 0
             ' Slots 4 and 5 are year one, 6 and 7 year two, and 3 and 8 year three, each as a
             ' plain and an inflated amount. Years already passed are zeroed. These grade checks
-            ' ignore sch_status_mno. For an unset or elementary status, the block after them
-            ' overwrites all six slots, so it must stay last.
+            ' ignore sch_status_mno. For an unset, kindergarten or elementary status, the block
+            ' after them overwrites all six slots, so it must stay last.
             If eme_chi_edu_tbl2_3DAt.Item(0).sch_status_grade = 3 Then
                 moneyDAt4 = 0
                 moneyDAt5 = 0
@@ -141,7 +142,7 @@ Partial Public Class Form1
 
             ' Not yet in middle school, the exponent starts at the number of years until entry and
             ' rises by one for each later year.
-            If eme_chi_edu_tbl2_3DAt.Item(0).sch_status_mno = "" Or eme_chi_edu_tbl2_3DAt.Item(0).sch_status_mno = "小学校" Then
+            If eme_chi_edu_tbl2_3DAt.Item(0).sch_status_mno = "" Or eme_chi_edu_tbl2_3DAt.Item(0).sch_status_mno = "幼稚園" Or eme_chi_edu_tbl2_3DAt.Item(0).sch_status_mno = "小学校" Then
                 ' With no birthday, child_age stays 0, so start_year becomes 13, or 14 when the
                 ' base date is on or before April 1.
                 If Not fam_stru_tblDat.Item(0).Isfam_birthdayNull() Then
@@ -247,6 +248,8 @@ Partial Public Class Form1
         '別表の金額を参照する
         Dim moneyDAt, moneyDAt2, moneyDAt3 As Double
         Dim moneyDAt4, moneyDAt5, moneyDAt6, moneyDAt7, moneyDAt8 As Double
+        Dim input_val As Double
+        Double.TryParse(Me.subeme_chi_edu_mid_school_val4.Text, input_val)
         moneyDAt = 0
         moneyDAt2 = 0
         moneyDAt3 = 0
@@ -263,12 +266,12 @@ Partial Public Class Form1
                 ' in the handler above.
                 If eme_chi_edu_tbl2_4DAt.Item(0).sch_status_grade <> 1 Then
                     '入学でない場合
-                    moneyDAt = Math.Ceiling(CDbl(Me.subeme_chi_edu_mid_school_val4.Text) / CDbl(Decimal.Subtract(edu_mstDat.Item(0).school_age, eme_chi_edu_tbl2_4DAt.Item(0).sch_status_grade) + 1))
+                    moneyDAt = Math.Ceiling(input_val / CDbl(Decimal.Subtract(edu_mstDat.Item(0).school_age, eme_chi_edu_tbl2_4DAt.Item(0).sch_status_grade) + 1))
                     moneyDAt2 = moneyDAt
                 Else
                     school_pri_year1_money = edu_mstDat.Item(0).first_year_money + edu_mstDat.Item(0).next_year_money * (edu_mstDat.Item(0).school_age - 1)
-                    moneyDAt = Math.Ceiling(CDbl(Me.subeme_chi_edu_mid_school_val4.Text) * edu_mstDat.Item(0).first_year_money / school_pri_year1_money)
-                    moneyDAt2 = Math.Ceiling(CDbl(Me.subeme_chi_edu_mid_school_val4.Text) * edu_mstDat.Item(0).next_year_money / school_pri_year1_money)
+                    moneyDAt = Math.Ceiling(input_val * edu_mstDat.Item(0).first_year_money / school_pri_year1_money)
+                    moneyDAt2 = Math.Ceiling(input_val * edu_mstDat.Item(0).next_year_money / school_pri_year1_money)
                 End If
             ElseIf eme_chi_edu_tbl2_4DAt.Item(0).sch_status_mno = "大学" Or eme_chi_edu_tbl2_4DAt.Item(0).sch_status_mno = "高校" Then
                 moneyDAt = 0
@@ -276,8 +279,8 @@ Partial Public Class Form1
             Else
                 Dim school_pri_year1_money As Double
                 school_pri_year1_money = edu_mstDat.Item(0).first_year_money + edu_mstDat.Item(0).next_year_money * (edu_mstDat.Item(0).school_age - 1)
-                moneyDAt = Math.Ceiling(CDbl(Me.subeme_chi_edu_mid_school_val4.Text) * edu_mstDat.Item(0).first_year_money / school_pri_year1_money)
-                moneyDAt2 = Math.Ceiling(CDbl(Me.subeme_chi_edu_mid_school_val4.Text) * edu_mstDat.Item(0).next_year_money / school_pri_year1_money)
+                moneyDAt = Math.Ceiling(input_val * edu_mstDat.Item(0).first_year_money / school_pri_year1_money)
+                moneyDAt2 = Math.Ceiling(input_val * edu_mstDat.Item(0).next_year_money / school_pri_year1_money)
             End If
 
             Dim child_cars_up_per As Decimal
@@ -326,8 +329,8 @@ Partial Public Class Form1
             End If
 
             ' This block runs after the grade checks and overwrites all six slots when the status
-            ' is unset or elementary.
-            If eme_chi_edu_tbl2_4DAt.Item(0).sch_status_mno = "" Or eme_chi_edu_tbl2_4DAt.Item(0).sch_status_mno = "小学校" Then
+            ' is unset, kindergarten or elementary.
+            If eme_chi_edu_tbl2_4DAt.Item(0).sch_status_mno = "" Or eme_chi_edu_tbl2_4DAt.Item(0).sch_status_mno = "幼稚園" Or eme_chi_edu_tbl2_4DAt.Item(0).sch_status_mno = "小学校" Then
                 If Not fam_stru_tblDat.Item(0).Isfam_birthdayNull() Then
                     Dim birthsplit() As String
                     Dim birthday_str As String = fam_stru_tblDat.Item(0).fam_birthday
