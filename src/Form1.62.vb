@@ -27,6 +27,8 @@ Partial Public Class Form1
         Dim school_ex1 As Double
         Dim school_ex2 As Double
         Dim school_exSUM As Double
+        Dim input_val As Double
+        Double.TryParse(Me.subeme_chi_edu_mid_school_val5.Text, input_val)
         Dim schS As String
         ' The master row is looked up by 中学校 joined with mid_school_mno.
         schS = "中学校" & t_eme_chi_edu2_5(0).mid_school_mno
@@ -48,9 +50,8 @@ Partial Public Class Form1
                 If t_eme_chi_edu2_5(0).sch_status_grade <> 1 Then
                     ' Past the first year, the entered amount is split evenly over the remaining
                     ' years and rounded up. Example: school_age 3, grade 2 and 100000 give 2 years
-                    ' of 50000. Empty or non-numeric text throws here, and a grade of school_age +
-                    ' 1 makes the divisor 0.
-                    school_ex1 = Math.Ceiling(CDbl(Me.subeme_chi_edu_mid_school_val5.Text) / CDbl(t_edu_mst(0).school_age - (t_eme_chi_edu2_5(0).sch_status_grade) + 1))
+                    ' of 50000. A grade of school_age + 1 makes the divisor 0.
+                    school_ex1 = Math.Ceiling(input_val / CDbl(t_edu_mst(0).school_age - (t_eme_chi_edu2_5(0).sch_status_grade) + 1))
                     school_ex2 = school_ex1
                 Else
                     ' The split is weighted by the master's first-year and later-year amounts.
@@ -61,9 +62,9 @@ Partial Public Class Form1
                     ' then throws.
                     school_exSUM = CDbl(t_edu_mst(0).first_year_money + (t_edu_mst(0).next_year_money * (t_edu_mst(0).school_age - 1)))
 
-                    school_ex1 = Math.Ceiling(CDbl(Me.subeme_chi_edu_mid_school_val5.Text) * CDbl(t_edu_mst(0).first_year_money) / school_exSUM)
+                    school_ex1 = Math.Ceiling(input_val * CDbl(t_edu_mst(0).first_year_money) / school_exSUM)
 
-                    school_ex2 = Math.Ceiling(CDbl(Me.subeme_chi_edu_mid_school_val5.Text) * CDbl(t_edu_mst(0).next_year_money) / school_exSUM)
+                    school_ex2 = Math.Ceiling(input_val * CDbl(t_edu_mst(0).next_year_money) / school_exSUM)
                 End If
             ElseIf t_eme_chi_edu2_5(0).sch_status_mno = "大学" Or t_eme_chi_edu2_5(0).sch_status_mno = "高校" Then
                 ' In high school or university, middle school is over, so every year is stored as
@@ -73,9 +74,9 @@ Partial Public Class Form1
             Else
                 school_exSUM = CDbl(t_edu_mst(0).first_year_money + (t_edu_mst(0).next_year_money * (t_edu_mst(0).school_age - 1)))
 
-                school_ex1 = Math.Ceiling(CDbl(Me.subeme_chi_edu_mid_school_val5.Text) * CDbl(t_edu_mst(0).first_year_money) / school_exSUM)
+                school_ex1 = Math.Ceiling(input_val * CDbl(t_edu_mst(0).first_year_money) / school_exSUM)
 
-                school_ex2 = Math.Ceiling(CDbl(Me.subeme_chi_edu_mid_school_val5.Text) * CDbl(t_edu_mst(0).next_year_money) / school_exSUM)
+                school_ex2 = Math.Ceiling(input_val * CDbl(t_edu_mst(0).next_year_money) / school_exSUM)
             End If
             val = 0
 
@@ -124,7 +125,7 @@ Partial Public Class Form1
             ' This block runs after the grade checks and overwrites all six values, so a child not
             ' yet in middle school always gets exponents counted from age, whatever
             ' sch_status_grade holds.
-            If t_eme_chi_edu2_5(0).sch_status_mno = "" Or t_eme_chi_edu2_5(0).sch_status_mno = "小学校" Then
+            If t_eme_chi_edu2_5(0).sch_status_mno = "" Or t_eme_chi_edu2_5(0).sch_status_mno = "幼稚園" Or t_eme_chi_edu2_5(0).sch_status_mno = "小学校" Then
 
                 Dim age As Double
                 ' If fam_birthday is null, age stays 0, so the exponent becomes 13, or 14 when the
@@ -214,6 +215,8 @@ Partial Public Class Form1
         Dim school_ex1 As Double
         Dim school_ex2 As Double
         Dim school_exSUM As Double
+        Dim input_val As Double
+        Double.TryParse(Me.subeme_chi_edu_mid_school_val6.Text, input_val)
         Dim schS As String
         schS = "中学校" & t_eme_chi_edu2_6(0).mid_school_mno
         t_edu_mst = Me.Edu_mstTableAdapter.GetData(schS)
@@ -230,14 +233,14 @@ Partial Public Class Form1
 
             If t_eme_chi_edu2_6(0).sch_status_mno = "中学校" Then
                 If t_eme_chi_edu2_6(0).sch_status_grade <> 1 Then
-                    school_ex1 = Math.Ceiling(CDbl(Me.subeme_chi_edu_mid_school_val6.Text) / CDbl(t_edu_mst(0).school_age - (t_eme_chi_edu2_6(0).sch_status_grade) + 1))
+                    school_ex1 = Math.Ceiling(input_val / CDbl(t_edu_mst(0).school_age - (t_eme_chi_edu2_6(0).sch_status_grade) + 1))
                     school_ex2 = school_ex1
                 Else
                     school_exSUM = CDbl(t_edu_mst(0).first_year_money + (t_edu_mst(0).next_year_money * (t_edu_mst(0).school_age - 1)))
 
-                    school_ex1 = Math.Ceiling(CDbl(Me.subeme_chi_edu_mid_school_val6.Text) * CDbl(t_edu_mst(0).first_year_money) / school_exSUM)
+                    school_ex1 = Math.Ceiling(input_val * CDbl(t_edu_mst(0).first_year_money) / school_exSUM)
 
-                    school_ex2 = Math.Ceiling(CDbl(Me.subeme_chi_edu_mid_school_val6.Text) * CDbl(t_edu_mst(0).next_year_money) / school_exSUM)
+                    school_ex2 = Math.Ceiling(input_val * CDbl(t_edu_mst(0).next_year_money) / school_exSUM)
                 End If
             ElseIf t_eme_chi_edu2_6(0).sch_status_mno = "大学" Or t_eme_chi_edu2_6(0).sch_status_mno = "高校" Then
                 school_ex1 = 0
@@ -245,9 +248,9 @@ Partial Public Class Form1
             Else
                 school_exSUM = CDbl(t_edu_mst(0).first_year_money + (t_edu_mst(0).next_year_money * (t_edu_mst(0).school_age - 1)))
 
-                school_ex1 = Math.Ceiling(CDbl(Me.subeme_chi_edu_mid_school_val6.Text) * CDbl(t_edu_mst(0).first_year_money) / school_exSUM)
+                school_ex1 = Math.Ceiling(input_val * CDbl(t_edu_mst(0).first_year_money) / school_exSUM)
 
-                school_ex2 = Math.Ceiling(CDbl(Me.subeme_chi_edu_mid_school_val6.Text) * CDbl(t_edu_mst(0).next_year_money) / school_exSUM)
+                school_ex2 = Math.Ceiling(input_val * CDbl(t_edu_mst(0).next_year_money) / school_exSUM)
             End If
             val = 0
 
@@ -288,7 +291,7 @@ Partial Public Class Form1
                 high_ex5 = school_ex2
                 high_ex6 = Math.Pow((1 + per_imp / 100), val) * school_ex2
             End If
-            If t_eme_chi_edu2_6(0).sch_status_mno = "" Or t_eme_chi_edu2_6(0).sch_status_mno = "小学校" Then
+            If t_eme_chi_edu2_6(0).sch_status_mno = "" Or t_eme_chi_edu2_6(0).sch_status_mno = "幼稚園" Or t_eme_chi_edu2_6(0).sch_status_mno = "小学校" Then
 
                 Dim age As Double
                 If Not t_fam_str(0).Isfam_birthdayNull Then
