@@ -14,6 +14,8 @@ Partial Public Class Form1
         Dim mid_val_before_row As Double '初年度までの現状の金額（合計額÷（現年度－年度）＋１と初年度）
         Dim mid_val_row_next As Double '２年目の現状の金額
         Dim mid_val_before_row_vsam As Double '上昇率の指数とする経過年数
+        Dim input_val As Double
+        Double.TryParse(subeme_chi_edu_mid_school_val7.Text, input_val)
 
 
         ' Pending edits are committed and written before reading, so GetData and the totals see
@@ -69,7 +71,7 @@ Partial Public Class Form1
                         'その年にかかる学費 = 全体の学費 / 残りの在籍年数
                         '上昇させた金額　学費 x (1 + 増加率/100) ^ ([各分子数列の年度]-[基準年])
 
-                        mid_val_row_amt_split = Ceiling(CType(subeme_chi_edu_mid_school_val7.Text, Double) _
+                        mid_val_row_amt_split = Ceiling(input_val _
                                                 / (edu_mst.Item(0).school_age - .Item(0).sch_status_grade + 1))
 
                         mid_val_up_row_amt_split = mid_val_row_amt_split
@@ -82,10 +84,10 @@ Partial Public Class Form1
                         ' the split non-finite, and the Decimal conversion at 181 then fails.
                         periody = edu_mst.Item(0).first_year_money + (edu_mst.Item(0).next_year_money * (edu_mst.Item(0).school_age - 1))
                         '初年度の学費
-                        mid_val_row_amt_split = Ceiling(CType(subeme_chi_edu_mid_school_val7.Text, Double) _
+                        mid_val_row_amt_split = Ceiling(input_val _
                             * edu_mst.Item(0).first_year_money / periody)
                         '２年目以降の学費
-                        mid_val_up_row_amt_split = Ceiling(CType(subeme_chi_edu_mid_school_val7.Text, Double) _
+                        mid_val_up_row_amt_split = Ceiling(input_val _
                             * edu_mst.Item(0).next_year_money / periody)
                     End If
 
@@ -99,9 +101,9 @@ Partial Public Class Form1
                     ' status. It uses the same weighted split as a first-year pupil.
                     periody = edu_mst.Item(0).first_year_money + (edu_mst.Item(0).next_year_money * (edu_mst.Item(0).school_age - 1))
 
-                    mid_val_row_amt_split = Ceiling(CType(subeme_chi_edu_mid_school_val7.Text, Double) _
+                    mid_val_row_amt_split = Ceiling(input_val _
                             * edu_mst.Item(0).first_year_money / periody)
-                    mid_val_up_row_amt_split = Ceiling(CType(subeme_chi_edu_mid_school_val7.Text, Double) _
+                    mid_val_up_row_amt_split = Ceiling(input_val _
                         * edu_mst.Item(0).next_year_money / periody)
                 End If
 
@@ -155,7 +157,7 @@ Partial Public Class Form1
                 ' This block runs after the grade blocks and overwrites what they set, so a child
                 ' not yet in middle school always gets an exponent from the birthday, whatever its
                 ' grade.
-                If .Item(0).sch_status_mno = "" Or .Item(0).sch_status_mno = "小学校" Then
+                If .Item(0).sch_status_mno = "" Or .Item(0).sch_status_mno = "幼稚園" Or .Item(0).sch_status_mno = "小学校" Then
                     Dim monthdif As Double
                     ' With no birthday the year difference stays 0, so chidv_max comes out 13, or
                     ' 14 when the base date is on or before April 1.
@@ -276,6 +278,8 @@ Partial Public Class Form1
         Dim mid_val_before_row As Double '初年度までの現状の金額（合計額÷（現年度－年度）＋１と初年度）
         Dim mid_val_row_next As Double '２年目の現状の金額
         Dim mid_val_before_row_vsam As Double '上昇率の指数とする経過年数
+        Dim input_val As Double
+        Double.TryParse(subeme_chi_edu_mid_school_val8.Text, input_val)
 
 
         Eme_chi_edu_tbl2_8BindingSource.EndEdit()
@@ -318,7 +322,7 @@ Partial Public Class Form1
                         'その年にかかる学費 = 全体の学費 / 残りの在籍年数
                         '上昇させた金額　学費 x (1 + 増加率/100) ^ ([各分子数列の年度]-[基準年])
 
-                        mid_val_row_amt_split = Ceiling(CType(subeme_chi_edu_mid_school_val8.Text, Double) _
+                        mid_val_row_amt_split = Ceiling(input_val _
                                                 / (edu_mst.Item(0).school_age - .Item(0).sch_status_grade + 1))
 
                         mid_val_up_row_amt_split = mid_val_row_amt_split
@@ -326,10 +330,10 @@ Partial Public Class Form1
                     Else
                         periody = edu_mst.Item(0).first_year_money + (edu_mst.Item(0).next_year_money * (edu_mst.Item(0).school_age - 1))
                         '初年度の学費
-                        mid_val_row_amt_split = Ceiling(CType(subeme_chi_edu_mid_school_val8.Text, Double) _
+                        mid_val_row_amt_split = Ceiling(input_val _
                             * edu_mst.Item(0).first_year_money / periody)
                         '２年目以降の学費
-                        mid_val_up_row_amt_split = Ceiling(CType(subeme_chi_edu_mid_school_val8.Text, Double) _
+                        mid_val_up_row_amt_split = Ceiling(input_val _
                             * edu_mst.Item(0).next_year_money / periody)
                     End If
 
@@ -339,9 +343,9 @@ Partial Public Class Form1
                 Else
                     periody = edu_mst.Item(0).first_year_money + (edu_mst.Item(0).next_year_money * (edu_mst.Item(0).school_age - 1))
 
-                    mid_val_row_amt_split = Ceiling(CType(subeme_chi_edu_mid_school_val8.Text, Double) _
+                    mid_val_row_amt_split = Ceiling(input_val _
                             * edu_mst.Item(0).first_year_money / periody)
-                    mid_val_up_row_amt_split = Ceiling(CType(subeme_chi_edu_mid_school_val8.Text, Double) _
+                    mid_val_up_row_amt_split = Ceiling(input_val _
                         * edu_mst.Item(0).next_year_money / periody)
                 End If
 
@@ -386,7 +390,7 @@ Partial Public Class Form1
 
                 End If
 
-                If .Item(0).sch_status_mno = "" Or .Item(0).sch_status_mno = "小学校" Then
+                If .Item(0).sch_status_mno = "" Or .Item(0).sch_status_mno = "幼稚園" Or .Item(0).sch_status_mno = "小学校" Then
                     Dim monthdif As Double
                     If Not fam_birth.Item(0).Isfam_birthdayNull() Then
                         Dim eme_adm_birthday As String = fam_birth.Item(0).fam_birthday
