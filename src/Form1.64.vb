@@ -60,6 +60,8 @@ Partial Public Class Form1
         Dim subeme_chi_edu_high_school_up_val1 As Double
         Dim subeme_chi_edu_high_school_up_val2 As Double
         Dim vals As Double
+        Dim input_val As Double
+        Double.TryParse(subeme_chi_edu_high_school_val2.Text, input_val)
         Dim str_fam_birthday() As String
         Dim subage As Double
         Dim up_pow As Integer
@@ -71,10 +73,9 @@ Partial Public Class Form1
                 If eme_chi_edu_tbl2_table.Item(0).sch_status_grade <> 1 Then
                     ' Already past the first year: the entered amount is spread evenly over the
                     ' years left, rounded up. With school_age 3, grade 2 and 900001 entered, 2
-                    ' years remain and each gets 450001. The box text is converted implicitly, so
-                    ' it must hold a number.
+                    ' years remain and each gets 450001.
                     subeme_chi_edu_high_school_all_val = _
-                        Math.Ceiling(subeme_chi_edu_high_school_val2.Text / Convert.ToDouble((high_school_table.Item(0).school_age - eme_chi_edu_tbl2_table.Item(0).sch_status_grade + 1)))
+                        Math.Ceiling(input_val / Convert.ToDouble((high_school_table.Item(0).school_age - eme_chi_edu_tbl2_table.Item(0).sch_status_grade + 1)))
                     subeme_chi_edu_high_school = subeme_chi_edu_high_school_all_val
                 Else
                     ' Weight of the whole course: one first year plus (school_age - 1) later years
@@ -85,8 +86,8 @@ Partial Public Class Form1
                     ' school_age 3 and 1300000 entered, vals is 1300000, the first year gets
                     ' 500000 and each later year 400000. Rounding up can make the shares add up to
                     ' more than the amount entered.
-                    subeme_chi_edu_high_school_all_val = Math.Ceiling(subeme_chi_edu_high_school_val2.Text * Convert.ToDouble(high_school_table.Item(0).first_year_money) / vals)
-                    subeme_chi_edu_high_school = Math.Ceiling(subeme_chi_edu_high_school_val2.Text * Convert.ToDouble(high_school_table.Item(0).next_year_money) / vals)
+                    subeme_chi_edu_high_school_all_val = Math.Ceiling(input_val * Convert.ToDouble(high_school_table.Item(0).first_year_money) / vals)
+                    subeme_chi_edu_high_school = Math.Ceiling(input_val * Convert.ToDouble(high_school_table.Item(0).next_year_money) / vals)
                 End If
             ElseIf eme_chi_edu_tbl2_table.Item(0).sch_status_mno = "大学" Then
                 ' At university no high-school cost remains, so every year below works from 0.
@@ -94,8 +95,8 @@ Partial Public Class Form1
                 subeme_chi_edu_high_school = subeme_chi_edu_high_school_all_val
             Else
                 vals = Convert.ToDouble(high_school_table.Item(0).first_year_money + high_school_table.Item(0).next_year_money * (high_school_table.Item(0).school_age - 1))
-                subeme_chi_edu_high_school_all_val = Math.Ceiling(subeme_chi_edu_high_school_val2.Text * Convert.ToDouble(high_school_table.Item(0).first_year_money) / vals)
-                subeme_chi_edu_high_school = Math.Ceiling(subeme_chi_edu_high_school_val2.Text * Convert.ToDouble(high_school_table.Item(0).next_year_money) / vals)
+                subeme_chi_edu_high_school_all_val = Math.Ceiling(input_val * Convert.ToDouble(high_school_table.Item(0).first_year_money) / vals)
+                subeme_chi_edu_high_school = Math.Ceiling(input_val * Convert.ToDouble(high_school_table.Item(0).next_year_money) / vals)
             End If
 
 
@@ -151,10 +152,10 @@ Partial Public Class Form1
 
             End If
 
-            ' An empty status or a primary or middle school status means high school has not
+            ' An empty, kindergarten, primary or middle school status means high school has not
             ' started, so the rise is applied from the base date up to each high-school year. This
             ' block must stay after the grade blocks because it replaces their values.
-            If eme_chi_edu_tbl2_table.Item(0).sch_status_mno = "" Or eme_chi_edu_tbl2_table.Item(0).sch_status_mno = "小学校" Or eme_chi_edu_tbl2_table.Item(0).sch_status_mno = "中学校" Then
+            If eme_chi_edu_tbl2_table.Item(0).sch_status_mno = "" Or eme_chi_edu_tbl2_table.Item(0).sch_status_mno = "幼稚園" Or eme_chi_edu_tbl2_table.Item(0).sch_status_mno = "小学校" Or eme_chi_edu_tbl2_table.Item(0).sch_status_mno = "中学校" Then
                 ' With no birthday, subage stays 0, so up_pow becomes 16 or 17 depending only on
                 ' the base date.
                 If Not fam_stru_table.Item(0).Isfam_birthdayNull Then
@@ -284,6 +285,8 @@ Partial Public Class Form1
         Dim subeme_chi_edu_high_school_up_val1 As Double
         Dim subeme_chi_edu_high_school_up_val2 As Double
         Dim vals As Double
+        Dim input_val As Double
+        Double.TryParse(subeme_chi_edu_high_school_val3.Text, input_val)
         Dim str_fam_birthday() As String
         Dim subage As Double
         Dim up_pow As Integer
@@ -292,20 +295,20 @@ Partial Public Class Form1
             If eme_chi_edu_tbl2_table.Item(0).sch_status_mno = "高校" Then
                 If eme_chi_edu_tbl2_table.Item(0).sch_status_grade <> 1 Then
                     subeme_chi_edu_high_school_all_val = _
-                        Math.Ceiling(subeme_chi_edu_high_school_val3.Text / Convert.ToDouble((high_school_table.Item(0).school_age - eme_chi_edu_tbl2_table.Item(0).sch_status_grade + 1)))
+                        Math.Ceiling(input_val / Convert.ToDouble((high_school_table.Item(0).school_age - eme_chi_edu_tbl2_table.Item(0).sch_status_grade + 1)))
                     subeme_chi_edu_high_school = subeme_chi_edu_high_school_all_val
                 Else
                     vals = Convert.ToDouble(high_school_table.Item(0).first_year_money + high_school_table.Item(0).next_year_money * (high_school_table.Item(0).school_age - 1))
-                    subeme_chi_edu_high_school_all_val = Math.Ceiling(subeme_chi_edu_high_school_val3.Text * Convert.ToDouble(high_school_table.Item(0).first_year_money) / vals)
-                    subeme_chi_edu_high_school = Math.Ceiling(subeme_chi_edu_high_school_val3.Text * Convert.ToDouble(high_school_table.Item(0).next_year_money) / vals)
+                    subeme_chi_edu_high_school_all_val = Math.Ceiling(input_val * Convert.ToDouble(high_school_table.Item(0).first_year_money) / vals)
+                    subeme_chi_edu_high_school = Math.Ceiling(input_val * Convert.ToDouble(high_school_table.Item(0).next_year_money) / vals)
                 End If
             ElseIf eme_chi_edu_tbl2_table.Item(0).sch_status_mno = "大学" Then
                 subeme_chi_edu_high_school_all_val = 0
                 subeme_chi_edu_high_school = subeme_chi_edu_high_school_all_val
             Else
                 vals = Convert.ToDouble(high_school_table.Item(0).first_year_money + high_school_table.Item(0).next_year_money * (high_school_table.Item(0).school_age - 1))
-                subeme_chi_edu_high_school_all_val = Math.Ceiling(subeme_chi_edu_high_school_val3.Text * Convert.ToDouble(high_school_table.Item(0).first_year_money) / vals)
-                subeme_chi_edu_high_school = Math.Ceiling(subeme_chi_edu_high_school_val3.Text * Convert.ToDouble(high_school_table.Item(0).next_year_money) / vals)
+                subeme_chi_edu_high_school_all_val = Math.Ceiling(input_val * Convert.ToDouble(high_school_table.Item(0).first_year_money) / vals)
+                subeme_chi_edu_high_school = Math.Ceiling(input_val * Convert.ToDouble(high_school_table.Item(0).next_year_money) / vals)
             End If
 
 
@@ -348,7 +351,7 @@ Partial Public Class Form1
 
             End If
 
-            If eme_chi_edu_tbl2_table.Item(0).sch_status_mno = "" Or eme_chi_edu_tbl2_table.Item(0).sch_status_mno = "小学校" Or eme_chi_edu_tbl2_table.Item(0).sch_status_mno = "中学校" Then
+            If eme_chi_edu_tbl2_table.Item(0).sch_status_mno = "" Or eme_chi_edu_tbl2_table.Item(0).sch_status_mno = "幼稚園" Or eme_chi_edu_tbl2_table.Item(0).sch_status_mno = "小学校" Or eme_chi_edu_tbl2_table.Item(0).sch_status_mno = "中学校" Then
                 If Not fam_stru_table.Item(0).Isfam_birthdayNull Then
                     str_fam_birthday = Split(fam_stru_table.Item(0).fam_birthday, "/")
                     subage = str_base_date(0) - str_fam_birthday(0)
