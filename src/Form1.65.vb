@@ -128,6 +128,7 @@ Partial Public Class Form1
             ' overwrites anything they set. All three years are inflated from the start of high
             ' school, not from now.
             If GetEme_chi_edu_tbl2Data(0).sch_status_mno = "" Or
+               GetEme_chi_edu_tbl2Data(0).sch_status_mno = "幼稚園" Or
                GetEme_chi_edu_tbl2Data(0).sch_status_mno = "小学校" Or
                GetEme_chi_edu_tbl2Data(0).sch_status_mno = "中学校" Then
                 If Not Fam_stru_tblData(0).Isfam_birthdayNull Then
@@ -289,6 +290,7 @@ Partial Public Class Form1
             ' For a child not yet in high school, this overwrites the grade blocks. The exponent
             ' counts years from now until each high-school year.
             If GetEme_chi_edu_tbl2Data(0).sch_status_mno = "" Or
+               GetEme_chi_edu_tbl2Data(0).sch_status_mno = "幼稚園" Or
                GetEme_chi_edu_tbl2Data(0).sch_status_mno = "小学校" Or
                GetEme_chi_edu_tbl2Data(0).sch_status_mno = "中学校" Then
                 If Not Fam_stru_tblData(0).Isfam_birthdayNull Then
