@@ -118,7 +118,7 @@ Partial Public Class Form1
             ' start_idx is 2. The first high-school year is inflated by (1 + rate/100)^2 and the
             ' next two by powers 3 and 4. This block overwrites whatever the grade blocks above
             ' set.
-            If childedudt(0).sch_status_mno = "" Or childedudt(0).sch_status_mno = "小学校" Or childedudt(0).sch_status_mno = "中学校" Then
+            If childedudt(0).sch_status_mno = "" Or childedudt(0).sch_status_mno = "幼稚園" Or childedudt(0).sch_status_mno = "小学校" Or childedudt(0).sch_status_mno = "中学校" Then
                 If fam_struc_dt(0).Isfam_birthdayNull = False Then
                     Dim bir_date As String()
                     Dim bir As String = fam_struc_dt(0).fam_birthday
@@ -270,7 +270,7 @@ Partial Public Class Form1
                 third_upval = Math.Pow(1 + (rate / 100), idx) * second
             End If
 
-            If childedudt(0).sch_status_mno = "" Or childedudt(0).sch_status_mno = "小学校" Or childedudt(0).sch_status_mno = "中学校" Then
+            If childedudt(0).sch_status_mno = "" Or childedudt(0).sch_status_mno = "幼稚園" Or childedudt(0).sch_status_mno = "小学校" Or childedudt(0).sch_status_mno = "中学校" Then
                 If fam_struc_dt(0).Isfam_birthdayNull = False Then
                     Dim bir_date As String()
                     Dim bir As String = fam_struc_dt(0).fam_birthday
