@@ -32,6 +32,8 @@ Partial Public Class Form1
         Dim famstrdatatable As moneyDataSet.fam_stru_tblDataTable
         famstrdatatable = Me.Fam_stru_tblTableAdapter.GetDataBy1(plan_sel_family_no.Text, sel_fami_pat_no.Text, emedt2.Item(0).child_edu_fs_no)
         Dim first_high_val, second_high_val, first_allyear_val As Double
+        Dim input_val As Double
+        Double.TryParse(subeme_chi_edu_high_school_val8.Text, input_val)
         Dim high_school_name = "高校" & emedt2.Item(0).high_school_mno
         Dim fstrdatatable As moneyDataSet.edu_mstDataTable = Me.Edu_mstTableAdapter.GetData(high_school_name)
         ' With no master row for this school, nothing is stored or recalculated.
@@ -40,15 +42,15 @@ Partial Public Class Form1
                 If emedt2.Item(0).sch_status_grade <> 1 Then
                     ' In grade 2 or 3, the amount is spread evenly over the remaining years. With
                     ' school_age 3 and grade 2, that is 2 years: 300000 becomes 150000 per year.
-                    first_high_val = Math.Ceiling(subeme_chi_edu_high_school_val8.Text / CDbl(fstrdatatable.Item(0).school_age - emedt2.Item(0).sch_status_grade + 1))
+                    first_high_val = Math.Ceiling(input_val / CDbl(fstrdatatable.Item(0).school_age - emedt2.Item(0).sch_status_grade + 1))
                     second_high_val = first_high_val
                 Else
                     ' Otherwise the amount is split in the master's first-year to later-year
                     ' ratio. With 500000 and 400000 over 3 years, the total is 1300000. An input
                     ' of 1000000 gives ceil(384615.4)=384616 and ceil(307692.3)=307693.
                     first_allyear_val = CDbl(fstrdatatable.Item(0).first_year_money + fstrdatatable.Item(0).next_year_money * (fstrdatatable.Item(0).school_age - 1))
-                    first_high_val = Math.Ceiling(subeme_chi_edu_high_school_val8.Text * CDbl(fstrdatatable.Item(0).first_year_money) / first_allyear_val)
-                    second_high_val = Math.Ceiling(subeme_chi_edu_high_school_val8.Text * CDbl(fstrdatatable.Item(0).next_year_money) / first_allyear_val)
+                    first_high_val = Math.Ceiling(input_val * CDbl(fstrdatatable.Item(0).first_year_money) / first_allyear_val)
+                    second_high_val = Math.Ceiling(input_val * CDbl(fstrdatatable.Item(0).next_year_money) / first_allyear_val)
                 End If
             ElseIf emedt2.Item(0).sch_status_mno = "大学" Then
                 ' A child already at 大学 gets no high-school cost.
@@ -56,8 +58,8 @@ Partial Public Class Form1
                 second_high_val = first_high_val
             Else
                 first_allyear_val = CDbl(fstrdatatable.Item(0).first_year_money + fstrdatatable.Item(0).next_year_money * (fstrdatatable.Item(0).school_age - 1))
-                first_high_val = Math.Ceiling(subeme_chi_edu_high_school_val8.Text * CDbl(fstrdatatable.Item(0).first_year_money) / first_allyear_val)
-                second_high_val = Math.Ceiling(subeme_chi_edu_high_school_val8.Text * CDbl(fstrdatatable.Item(0).next_year_money) / first_allyear_val)
+                first_high_val = Math.Ceiling(input_val * CDbl(fstrdatatable.Item(0).first_year_money) / first_allyear_val)
+                second_high_val = Math.Ceiling(input_val * CDbl(fstrdatatable.Item(0).next_year_money) / first_allyear_val)
             End If
             ' school_year is the number of yearly increases applied. A value of 0 means the cost
             ' is left as entered.
@@ -97,7 +99,7 @@ Partial Public Class Form1
                 high_three_val = second_high_val
                 high_three_upval = (1 + wage_up_per / 100) ^ school_year * second_high_val
             End If
-            If emedt2.Item(0).sch_status_mno = "" Or emedt2.Item(0).sch_status_mno = "小学校" Or emedt2.Item(0).sch_status_mno = "中学校" Then
+            If emedt2.Item(0).sch_status_mno = "" Or emedt2.Item(0).sch_status_mno = "幼稚園" Or emedt2.Item(0).sch_status_mno = "小学校" Or emedt2.Item(0).sch_status_mno = "中学校" Then
                 If Not famstrdatatable.Item(0).Isfam_birthdayNull Then
                     ' sys_year becomes the child's school-year age at base_date. A birthday on or
                     ' before April 1 counts one year more. A base_date on or before April 1 counts
