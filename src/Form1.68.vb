@@ -280,7 +280,7 @@ Partial Public Class Form1
             End If
             ' Below university, values set by a grade block above are replaced. The exponent
             ' restarts at the number of years left until university instead of 0.
-            If er2_dt(0).sch_status_mno = "" Or er2_dt(0).sch_status_mno = "小学校" Or er2_dt(0).sch_status_mno = "中学校" Or er2_dt(0).sch_status_mno = "高校" Then
+            If er2_dt(0).sch_status_mno = "" Or er2_dt(0).sch_status_mno = "幼稚園" Or er2_dt(0).sch_status_mno = "小学校" Or er2_dt(0).sch_status_mno = "中学校" Or er2_dt(0).sch_status_mno = "高校" Then
                 '入力学校が高卒以下の場合 入力学校の現時点での学年を求めて4月以降の費用を求める
                 Dim nen_dif As Double
                 If Not far_dt(0).Isfam_birthdayNull Then
