@@ -327,7 +327,7 @@ Partial Public Class Form1
 
             ' For a child not yet at university, this block overrides the grade results. Inflation
             ' starts 19 minus the child's current school-year age years out.
-            If eme_chi_edu_adp1(0).sch_status_mno = "" Or eme_chi_edu_adp1(0).sch_status_mno = "小学校" Or eme_chi_edu_adp1(0).sch_status_mno = "中学校" Or eme_chi_edu_adp1(0).sch_status_mno = "高校" Then
+            If eme_chi_edu_adp1(0).sch_status_mno = "" Or eme_chi_edu_adp1(0).sch_status_mno = "幼稚園" Or eme_chi_edu_adp1(0).sch_status_mno = "小学校" Or eme_chi_edu_adp1(0).sch_status_mno = "中学校" Or eme_chi_edu_adp1(0).sch_status_mno = "高校" Then
                 Dim diff_years As Double
                 Dim birthday_Str As String
                 ' With no birthday, diff_years stays 0 (or -1 after the base-date check), so
