@@ -248,7 +248,7 @@ Partial Public Class Form1
             End If
             ' For statuses before university, this block overwrites the slots set by the grade
             ' blocks above, so it has to stay after them.
-            If dtc(0).sch_status_mno = "" Or dtc(0).sch_status_mno = "小学校" Or dtc(0).sch_status_mno = "中学校" Or dtc(0).sch_status_mno = "高校" Then
+            If dtc(0).sch_status_mno = "" Or dtc(0).sch_status_mno = "幼稚園" Or dtc(0).sch_status_mno = "小学校" Or dtc(0).sch_status_mno = "中学校" Or dtc(0).sch_status_mno = "高校" Then
                 ' With no birthday, ch_s_gra_val stays 0, so n_up_y below becomes 19 or 20.
                 If Not dtf(0).Isfam_birthdayNull Then
                     Dim sn1() As String
