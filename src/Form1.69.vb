@@ -37,6 +37,8 @@ Partial Public Class Form1
         Dim college_scv As Double
         Dim college_scs As Double
         Dim col_total As Double
+        Dim input_val As Double
+        Double.TryParse(subeme_chi_edu_college_school_val3.Text, input_val)
 
         Dim cc As String
 
@@ -88,7 +90,7 @@ Partial Public Class Form1
                         ' 2 gives 3 years of 1,000,000. If grade is above school_age, both amounts
                         ' stay zero.
                         If edu_mst.Item(0).school_age >= eme_table.Item(0).sch_status_grade Then
-                            college_scv = Math.Ceiling(CDbl(subeme_chi_edu_college_school_val3.Text) / CDbl(edu_mst.Item(0).school_age - eme_table.Item(0).sch_status_grade + 1))
+                            college_scv = Math.Ceiling(input_val / CDbl(edu_mst.Item(0).school_age - eme_table.Item(0).sch_status_grade + 1))
                             college_scs = college_scv
                         End If
                     Else
@@ -101,12 +103,12 @@ Partial Public Class Form1
                             ' 100,000. Ceiling can make the yearly sum exceed the entered cost
                             ' slightly.
                             col_total = CDbl(edu_mst.Item(0).first_year_money + edu_mst.Item(0).send_money + (edu_mst.Item(0).next_year_money + edu_mst.Item(0).send_money) * (edu_mst.Item(0).school_age - 1))
-                            college_scv = Math.Ceiling((CDbl(subeme_chi_edu_college_school_val3.Text)) * CDbl(edu_mst.Item(0).first_year_money + edu_mst.Item(0).send_money) / col_total)
-                            college_scs = Math.Ceiling((CDbl(subeme_chi_edu_college_school_val3.Text)) * CDbl(edu_mst.Item(0).next_year_money + edu_mst.Item(0).send_money) / col_total)
+                            college_scv = Math.Ceiling(input_val * CDbl(edu_mst.Item(0).first_year_money + edu_mst.Item(0).send_money) / col_total)
+                            college_scs = Math.Ceiling(input_val * CDbl(edu_mst.Item(0).next_year_money + edu_mst.Item(0).send_money) / col_total)
                         Else
                             col_total = CDbl(edu_mst.Item(0).first_year_money + edu_mst.Item(0).next_year_money * (edu_mst.Item(0).school_age - 1))
-                            college_scv = Math.Ceiling((CDbl(subeme_chi_edu_college_school_val3.Text)) * CDbl(edu_mst.Item(0).first_year_money) / col_total)
-                            college_scs = Math.Ceiling((CDbl(subeme_chi_edu_college_school_val3.Text)) * CDbl(edu_mst.Item(0).next_year_money) / col_total)
+                            college_scv = Math.Ceiling(input_val * CDbl(edu_mst.Item(0).first_year_money) / col_total)
+                            college_scs = Math.Ceiling(input_val * CDbl(edu_mst.Item(0).next_year_money) / col_total)
                         End If
                     End If
                 Else
@@ -114,12 +116,12 @@ Partial Public Class Form1
                     ' student.
                     If eme_table.Item(0).area_mno = "仕送り" Then
                         col_total = CDbl(edu_mst.Item(0).first_year_money + edu_mst.Item(0).send_money + (edu_mst.Item(0).next_year_money + edu_mst.Item(0).send_money) * (edu_mst.Item(0).school_age - 1))
-                        college_scv = Math.Ceiling((CDbl(subeme_chi_edu_college_school_val3.Text)) * CDbl(edu_mst.Item(0).first_year_money + edu_mst.Item(0).send_money) / col_total)
-                        college_scs = Math.Ceiling((CDbl(subeme_chi_edu_college_school_val3.Text)) * CDbl(edu_mst.Item(0).next_year_money + edu_mst.Item(0).send_money) / col_total)
+                        college_scv = Math.Ceiling(input_val * CDbl(edu_mst.Item(0).first_year_money + edu_mst.Item(0).send_money) / col_total)
+                        college_scs = Math.Ceiling(input_val * CDbl(edu_mst.Item(0).next_year_money + edu_mst.Item(0).send_money) / col_total)
                     Else
                         col_total = CDbl(edu_mst.Item(0).first_year_money + edu_mst.Item(0).next_year_money * (edu_mst.Item(0).school_age - 1))
-                        college_scv = Math.Ceiling((CDbl(subeme_chi_edu_college_school_val3.Text)) * CDbl(edu_mst.Item(0).first_year_money) / col_total)
-                        college_scs = Math.Ceiling((CDbl(subeme_chi_edu_college_school_val3.Text)) * CDbl(edu_mst.Item(0).next_year_money) / col_total)
+                        college_scv = Math.Ceiling(input_val * CDbl(edu_mst.Item(0).first_year_money) / col_total)
+                        college_scs = Math.Ceiling(input_val * CDbl(edu_mst.Item(0).next_year_money) / col_total)
                     End If
                 End If
             End If
@@ -278,7 +280,7 @@ Partial Public Class Form1
 
             ' Before university, this block overwrites every slot. The first year is inflated over
             ' the years remaining until then.
-            If eme_table.Item(0).sch_status_mno = "" Or eme_table.Item(0).sch_status_mno = "小学校" Or eme_table.Item(0).sch_status_mno = "中学校" Or eme_table.Item(0).sch_status_mno = "高校" Then
+            If eme_table.Item(0).sch_status_mno = "" Or eme_table.Item(0).sch_status_mno = "幼稚園" Or eme_table.Item(0).sch_status_mno = "小学校" Or eme_table.Item(0).sch_status_mno = "中学校" Or eme_table.Item(0).sch_status_mno = "高校" Then
                 If Not fam_stru_table.Item(0).Isfam_birthdayNull Then
                     Dim fami_birth_tmp As String()
                     Dim fam_birthday As String = fam_stru_table.Item(0).fam_birthday
