@@ -28,6 +28,8 @@ Partial Public Class Form1
         Dim education_up_per As Decimal = incstb(0).education_up_per
         Dim fam_strutb As moneyDataSet.fam_stru_tblDataTable = Fam_stru_tblTableAdapter.GetDataBy1(CInt(plan_sel_family_no.Text), CInt(sel_fami_pat_no.Text), dtSelect3(0).child_edu_fs_no)
         Dim uni1, uni2, sumold As Double
+        Dim input_val As Double
+        Double.TryParse(subeme_chi_edu_college_school_val5.Text, input_val)
         Dim gak_type As String
         ' The edu_mst key is "大学" plus collenge_mno, with study_mno appended only for "私立" and
         ' only when it is set.
@@ -54,7 +56,7 @@ Partial Public Class Form1
                         ' grade 2 and 3,000,000 give 3 years of 1,000,000. A grade above
                         ' school_age leaves uni1 and uni2 at 0.
                         If edu_msttb(0).school_age >= dtSelect3(0).sch_status_grade Then
-                            uni1 = Math.Ceiling(CDbl(subeme_chi_edu_college_school_val5.Text) / (edu_msttb(0).school_age - dtSelect3(0).sch_status_grade + 1))
+                            uni1 = Math.Ceiling(input_val / (edu_msttb(0).school_age - dtSelect3(0).sch_status_grade + 1))
                             uni2 = uni1
                         End If
                     Else
@@ -67,12 +69,12 @@ Partial Public Class Form1
                             ' over the entered total by up to one per year. A sumold of 0 makes
                             ' the share infinite or NaN, and CDec then throws at the update.
                             sumold = edu_msttb(0).first_year_money + edu_msttb(0).send_money + (edu_msttb(0).next_year_money + edu_msttb(0).send_money) * (edu_msttb(0).school_age - 1)
-                            uni1 = Math.Ceiling(CDbl(subeme_chi_edu_college_school_val5.Text) * CDbl(edu_msttb(0).first_year_money + edu_msttb(0).send_money) / sumold)
-                            uni2 = Math.Ceiling(CDbl(subeme_chi_edu_college_school_val5.Text) * CDbl(edu_msttb(0).next_year_money + edu_msttb(0).send_money) / sumold)
+                            uni1 = Math.Ceiling(input_val * CDbl(edu_msttb(0).first_year_money + edu_msttb(0).send_money) / sumold)
+                            uni2 = Math.Ceiling(input_val * CDbl(edu_msttb(0).next_year_money + edu_msttb(0).send_money) / sumold)
                         Else
                             sumold = edu_msttb(0).first_year_money + (edu_msttb(0).next_year_money * (edu_msttb(0).school_age - 1))
-                            uni1 = Math.Ceiling(CDbl(subeme_chi_edu_college_school_val5.Text) * CDbl(edu_msttb(0).first_year_money) / sumold)
-                            uni2 = Math.Ceiling(CDbl(subeme_chi_edu_college_school_val5.Text) * CDbl(edu_msttb(0).next_year_money) / sumold)
+                            uni1 = Math.Ceiling(input_val * CDbl(edu_msttb(0).first_year_money) / sumold)
+                            uni2 = Math.Ceiling(input_val * CDbl(edu_msttb(0).next_year_money) / sumold)
                         End If
                     End If
                 Else
@@ -80,12 +82,12 @@ Partial Public Class Form1
                     ' child not yet at university.
                     If dtSelect3(0).area_mno = "仕送り" Then
                         sumold = edu_msttb(0).first_year_money + edu_msttb(0).send_money + (edu_msttb(0).next_year_money + edu_msttb(0).send_money) * (edu_msttb(0).school_age - 1)
-                        uni1 = Math.Ceiling(CDbl(subeme_chi_edu_college_school_val5.Text) * CDbl(edu_msttb(0).first_year_money + edu_msttb(0).send_money) / sumold)
-                        uni2 = Math.Ceiling(CDbl(subeme_chi_edu_college_school_val5.Text) * CDbl(edu_msttb(0).next_year_money + edu_msttb(0).send_money) / sumold)
+                        uni1 = Math.Ceiling(input_val * CDbl(edu_msttb(0).first_year_money + edu_msttb(0).send_money) / sumold)
+                        uni2 = Math.Ceiling(input_val * CDbl(edu_msttb(0).next_year_money + edu_msttb(0).send_money) / sumold)
                     Else
                         sumold = edu_msttb(0).first_year_money + (edu_msttb(0).next_year_money * (edu_msttb(0).school_age - 1))
-                        uni1 = Math.Ceiling(CDbl(subeme_chi_edu_college_school_val5.Text) * CDbl(edu_msttb(0).first_year_money) / sumold)
-                        uni2 = Math.Ceiling(CDbl(subeme_chi_edu_college_school_val5.Text) * CDbl(edu_msttb(0).next_year_money) / sumold)
+                        uni1 = Math.Ceiling(input_val * CDbl(edu_msttb(0).first_year_money) / sumold)
+                        uni2 = Math.Ceiling(input_val * CDbl(edu_msttb(0).next_year_money) / sumold)
                     End If
                 End If
             End If
@@ -268,6 +270,7 @@ Partial Public Class Form1
             ' wrote, under the same school_age tests, so for these statuses only the birthday and
             ' the base date decide the exponents.
             If dtSelect3(0).sch_status_mno = "" Or _
+             dtSelect3(0).sch_status_mno = "幼稚園" Or _
              dtSelect3(0).sch_status_mno = "小学校" Or _
              dtSelect3(0).sch_status_mno = "中学校" Or _
              dtSelect3(0).sch_status_mno = "高校" Then
