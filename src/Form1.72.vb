@@ -33,6 +33,8 @@ Partial Public Class Form1
         '大学教育費用の自動計算
         Dim first_year_val As Double = 0
         Dim next_year_val As Double = 0
+        Dim input_val As Double
+        Double.TryParse(Me.subeme_chi_edu_college_school_val6.Text, input_val)
         Dim edu_mstDataTable_sch_name As String
         ' The master is looked up by name: 大学 plus collenge_mno, with study_mno appended only for
         ' 私立 when study_mno is not empty.
@@ -60,8 +62,8 @@ Partial Public Class Form1
                             ' over the remaining years, counting the current one. Example:
                             ' school_age 4, grade 2 and 1,000,000 give Ceiling(1,000,000 / 3) =
                             ' 333,334 a year. If the grade is above school_age, both amounts stay
-                            ' 0. Text that is not a number throws on the implicit conversion.
-                            first_year_val = Math.Ceiling(Me.subeme_chi_edu_college_school_val6.Text / Convert.ToDouble(edu_mstDataTable.Item(0).school_age - Eme_chi_edu_tbl2_6DataTable.Item(0).sch_status_grade + 1))
+                            ' 0.
+                            first_year_val = Math.Ceiling(input_val / Convert.ToDouble(edu_mstDataTable.Item(0).school_age - Eme_chi_edu_tbl2_6DataTable.Item(0).sch_status_grade + 1))
                             next_year_val = first_year_val
                         End If
                     Else
@@ -70,8 +72,8 @@ Partial Public Class Form1
                             ' With 仕送り, send_money is added to every year's weight, the first year
                             ' included.
                             ekee = edu_mstDataTable.Item(0).first_year_money + edu_mstDataTable.Item(0).send_money + (edu_mstDataTable.Item(0).next_year_money + edu_mstDataTable.Item(0).send_money) * (edu_mstDataTable.Item(0).school_age - 1)
-                            first_year_val = Math.Ceiling(Me.subeme_chi_edu_college_school_val6.Text * Convert.ToDouble(edu_mstDataTable.Item(0).first_year_money + edu_mstDataTable.Item(0).send_money) / ekee)
-                            next_year_val = Math.Ceiling(Me.subeme_chi_edu_college_school_val6.Text * Convert.ToDouble(edu_mstDataTable.Item(0).next_year_money + edu_mstDataTable.Item(0).send_money) / ekee)
+                            first_year_val = Math.Ceiling(input_val * Convert.ToDouble(edu_mstDataTable.Item(0).first_year_money + edu_mstDataTable.Item(0).send_money) / ekee)
+                            next_year_val = Math.Ceiling(input_val * Convert.ToDouble(edu_mstDataTable.Item(0).next_year_money + edu_mstDataTable.Item(0).send_money) / ekee)
                         Else
                             ' The entered total is split in proportion to the master's first-year
                             ' and later-year costs. Example: first_year_money 800, next_year_money
@@ -80,8 +82,8 @@ Partial Public Class Form1
                             ' slightly more than the total. An ekee of 0 makes the Double division
                             ' give Infinity or NaN rather than throw.
                             ekee = edu_mstDataTable.Item(0).first_year_money + edu_mstDataTable.Item(0).next_year_money * (edu_mstDataTable.Item(0).school_age - 1)
-                            first_year_val = Math.Ceiling(Me.subeme_chi_edu_college_school_val6.Text * Convert.ToDouble(edu_mstDataTable.Item(0).first_year_money) / ekee)
-                            next_year_val = Math.Ceiling(Me.subeme_chi_edu_college_school_val6.Text * Convert.ToDouble(edu_mstDataTable.Item(0).next_year_money) / ekee)
+                            first_year_val = Math.Ceiling(input_val * Convert.ToDouble(edu_mstDataTable.Item(0).first_year_money) / ekee)
+                            next_year_val = Math.Ceiling(input_val * Convert.ToDouble(edu_mstDataTable.Item(0).next_year_money) / ekee)
                         End If
                     End If
                 Else
@@ -90,12 +92,12 @@ Partial Public Class Form1
                     Dim ekee As Double
                     If Eme_chi_edu_tbl2_6DataTable.Item(0).area_mno = "仕送り" Then
                         ekee = edu_mstDataTable.Item(0).first_year_money + edu_mstDataTable.Item(0).send_money + (edu_mstDataTable.Item(0).next_year_money + edu_mstDataTable.Item(0).send_money) * (edu_mstDataTable.Item(0).school_age - 1)
-                        first_year_val = Math.Ceiling(Me.subeme_chi_edu_college_school_val6.Text * Convert.ToDouble(edu_mstDataTable.Item(0).first_year_money + edu_mstDataTable.Item(0).send_money) / ekee)
-                        next_year_val = Math.Ceiling(Me.subeme_chi_edu_college_school_val6.Text * Convert.ToDouble(edu_mstDataTable.Item(0).next_year_money + edu_mstDataTable.Item(0).send_money) / ekee)
+                        first_year_val = Math.Ceiling(input_val * Convert.ToDouble(edu_mstDataTable.Item(0).first_year_money + edu_mstDataTable.Item(0).send_money) / ekee)
+                        next_year_val = Math.Ceiling(input_val * Convert.ToDouble(edu_mstDataTable.Item(0).next_year_money + edu_mstDataTable.Item(0).send_money) / ekee)
                     Else
                         ekee = edu_mstDataTable.Item(0).first_year_money + edu_mstDataTable.Item(0).next_year_money * (edu_mstDataTable.Item(0).school_age - 1)
-                        first_year_val = Math.Ceiling(Me.subeme_chi_edu_college_school_val6.Text * Convert.ToDouble(edu_mstDataTable.Item(0).first_year_money) / ekee)
-                        next_year_val = Math.Ceiling(Me.subeme_chi_edu_college_school_val6.Text * Convert.ToDouble(edu_mstDataTable.Item(0).next_year_money) / ekee)
+                        first_year_val = Math.Ceiling(input_val * Convert.ToDouble(edu_mstDataTable.Item(0).first_year_money) / ekee)
+                        next_year_val = Math.Ceiling(input_val * Convert.ToDouble(edu_mstDataTable.Item(0).next_year_money) / ekee)
                     End If
 
                 End If
@@ -267,7 +269,7 @@ Partial Public Class Form1
             ' This block runs after the grade blocks and uses the same school_age checks. For a
             ' pupil not yet at university it overwrites every slot a matching grade number filled,
             ' and its exponents start at the years left until entry instead of at 0.
-            If Eme_chi_edu_tbl2_6DataTable.Item(0).sch_status_mno = "" Or Eme_chi_edu_tbl2_6DataTable.Item(0).sch_status_mno = "小学校" Or Eme_chi_edu_tbl2_6DataTable.Item(0).sch_status_mno = "中学校" Or Eme_chi_edu_tbl2_6DataTable.Item(0).sch_status_mno = "高校" Then
+            If Eme_chi_edu_tbl2_6DataTable.Item(0).sch_status_mno = "" Or Eme_chi_edu_tbl2_6DataTable.Item(0).sch_status_mno = "幼稚園" Or Eme_chi_edu_tbl2_6DataTable.Item(0).sch_status_mno = "小学校" Or Eme_chi_edu_tbl2_6DataTable.Item(0).sch_status_mno = "中学校" Or Eme_chi_edu_tbl2_6DataTable.Item(0).sch_status_mno = "高校" Then
                 Dim age As Double
                 ' The age counts school years that begin in April. A birthday on or before April 1
                 ' counts one year older, and a base date on or before April 1 counts as the year
