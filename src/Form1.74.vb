@@ -23,6 +23,8 @@ Partial Public Class Form1
         Dim all_up_val As Double = 0 '教育総額（昇給）
         Dim bio_age As Integer
         Dim bio_age_all As Double
+        Dim input_val As Double
+        Double.TryParse(subeme_chi_edu_college_school_val8.Text, input_val)
 
         ' Commits and saves the edit first, so the GetData below reads the value just entered.
         Me.Eme_chi_edu_tbl2_8BindingSource.EndEdit()
@@ -80,7 +82,7 @@ Partial Public Class Form1
                         ' 0.
                         If univ_data(0).school_age >= chi_edu(0).sch_status_grade Then
                             '1年目
-                            uni_year1 = Ceiling((subeme_chi_edu_college_school_val8.Text) / CType((univ_data(0).school_age - chi_edu(0).sch_status_grade) + 1, System.Double))
+                            uni_year1 = Ceiling(input_val / CType((univ_data(0).school_age - chi_edu(0).sch_status_grade) + 1, System.Double))
                             uni_yearn = uni_year1
                         End If
                     Else
@@ -92,12 +94,12 @@ Partial Public Class Form1
                             ' year. Ceiling rounds each year up, so the years can sum to slightly
                             ' more than the entry.
                             send_uni_all = CType(univ_data(0).first_year_money + univ_data(0).send_money + (univ_data(0).next_year_money + univ_data(0).send_money) * (univ_data(0).school_age - 1), System.Double)
-                            uni_year1 = Ceiling((subeme_chi_edu_college_school_val8.Text) * CType(univ_data(0).first_year_money + univ_data(0).send_money, System.Double) / send_uni_all)
-                            uni_yearn = Ceiling((subeme_chi_edu_college_school_val8.Text) * CType(univ_data(0).next_year_money + univ_data(0).send_money, System.Double) / send_uni_all)
+                            uni_year1 = Ceiling(input_val * CType(univ_data(0).first_year_money + univ_data(0).send_money, System.Double) / send_uni_all)
+                            uni_yearn = Ceiling(input_val * CType(univ_data(0).next_year_money + univ_data(0).send_money, System.Double) / send_uni_all)
                         Else
                             send_uni_all = CType(univ_data(0).first_year_money + univ_data(0).next_year_money * (univ_data(0).school_age - 1), System.Double)
-                            uni_year1 = Ceiling((subeme_chi_edu_college_school_val8.Text) * CType(univ_data(0).first_year_money, System.Double) / send_uni_all)
-                            uni_yearn = Ceiling((subeme_chi_edu_college_school_val8.Text) * CType(univ_data(0).next_year_money, System.Double) / send_uni_all)
+                            uni_year1 = Ceiling(input_val * CType(univ_data(0).first_year_money, System.Double) / send_uni_all)
+                            uni_yearn = Ceiling(input_val * CType(univ_data(0).next_year_money, System.Double) / send_uni_all)
                         End If
                     End If
                 Else
@@ -105,12 +107,12 @@ Partial Public Class Form1
                     ' other than 大学.
                     If chi_edu(0).area_mno = "仕送り" Then
                         send_uni_all = CType(univ_data(0).first_year_money + univ_data(0).send_money + (univ_data(0).next_year_money + univ_data(0).send_money) * (univ_data(0).school_age - 1), System.Double)
-                        uni_year1 = Ceiling((subeme_chi_edu_college_school_val8.Text) * CType(univ_data(0).first_year_money + univ_data(0).send_money, System.Double) / send_uni_all)
-                        uni_yearn = Ceiling((subeme_chi_edu_college_school_val8.Text) * CType(univ_data(0).next_year_money + univ_data(0).send_money, System.Double) / send_uni_all)
+                        uni_year1 = Ceiling(input_val * CType(univ_data(0).first_year_money + univ_data(0).send_money, System.Double) / send_uni_all)
+                        uni_yearn = Ceiling(input_val * CType(univ_data(0).next_year_money + univ_data(0).send_money, System.Double) / send_uni_all)
                     Else
                         send_uni_all = CType(univ_data(0).first_year_money + univ_data(0).next_year_money * (univ_data(0).school_age - 1), System.Double)
-                        uni_year1 = Ceiling((subeme_chi_edu_college_school_val8.Text) * CType(univ_data(0).first_year_money, System.Double) / send_uni_all)
-                        uni_yearn = Ceiling((subeme_chi_edu_college_school_val8.Text) * CType(univ_data(0).next_year_money, System.Double) / send_uni_all)
+                        uni_year1 = Ceiling(input_val * CType(univ_data(0).first_year_money, System.Double) / send_uni_all)
+                        uni_yearn = Ceiling(input_val * CType(univ_data(0).next_year_money, System.Double) / send_uni_all)
                     End If
                 End If
             End If
@@ -283,7 +285,7 @@ Partial Public Class Form1
             ' at university, any grade stored for the current school is therefore ignored. The
             ' first university year is inflated over the years left until entry instead of over 0
             ' years.
-            If chi_edu(0).sch_status_mno = "" Or chi_edu(0).sch_status_mno = "小学校" Or chi_edu(0).sch_status_mno = "中学校" Or chi_edu(0).sch_status_mno = "高校" Then
+            If chi_edu(0).sch_status_mno = "" Or chi_edu(0).sch_status_mno = "幼稚園" Or chi_edu(0).sch_status_mno = "小学校" Or chi_edu(0).sch_status_mno = "中学校" Or chi_edu(0).sch_status_mno = "高校" Then
                 Dim bird_dat() As String
                 Dim all_bird_dat As String
 
