@@ -212,6 +212,8 @@ Partial Public Class Form1
         Dim year_count As Double
         Dim all_val As Double
         Dim upall_val As Double
+        Dim input_val As Double
+        Double.TryParse(maininc_chi_edu_ele_school_val1.Text, input_val)
 
         ' The pending edit is committed and written before GetData re-reads the row, so dt10 holds
         ' the value just typed rather than the old one.
@@ -250,7 +252,7 @@ Partial Public Class Form1
                     ' left, counting the current one. For example, school_age 6 and grade 3 give 4
                     ' years, and 400000 gives 100000 a year. Ceiling rounds each year up to a
                     ' whole unit.
-                    ele_kikan_val1 = Math.Ceiling((maininc_chi_edu_ele_school_val1.Text / (dt6(0).school_age - dt10(0).sch_status_grade + 1)))
+                    ele_kikan_val1 = Math.Ceiling((input_val / (dt6(0).school_age - dt10(0).sch_status_grade + 1)))
                     ele_kikan_val2 = ele_kikan_val1
 
                 Else
@@ -260,8 +262,8 @@ Partial Public Class Form1
                     ' into 150000 for the first year and 100000 for each later year. Because of
                     ' Ceiling, the six years can add up to slightly more than the total.
                     year_count = dt6(0).first_year_money + dt6(0).next_year_money * (dt6(0).school_age - 1)
-                    ele_kikan_val1 = Math.Ceiling((maininc_chi_edu_ele_school_val1.Text * dt6(0).first_year_money) / year_count)
-                    ele_kikan_val2 = Math.Ceiling((maininc_chi_edu_ele_school_val1.Text * dt6(0).next_year_money) / year_count)
+                    ele_kikan_val1 = Math.Ceiling((input_val * dt6(0).first_year_money) / year_count)
+                    ele_kikan_val2 = Math.Ceiling((input_val * dt6(0).next_year_money) / year_count)
                 End If
             ElseIf dt10(0).sch_status_mno = "大学" Or dt10(0).sch_status_mno = "高校" Or dt10(0).sch_status_mno = "中学校" Then
                 ele_kikan_val1 = 0
@@ -270,8 +272,8 @@ Partial Public Class Form1
                 ' Any other status, including an empty one for a child not yet at school, uses the
                 ' same first-year weighting as grade 1.
                 year_count = dt6(0).first_year_money + dt6(0).next_year_money * (dt6(0).school_age - 1)
-                ele_kikan_val1 = Math.Ceiling((maininc_chi_edu_ele_school_val1.Text * dt6(0).first_year_money) / year_count)
-                ele_kikan_val2 = Math.Ceiling((maininc_chi_edu_ele_school_val1.Text * dt6(0).next_year_money) / year_count)
+                ele_kikan_val1 = Math.Ceiling((input_val * dt6(0).first_year_money) / year_count)
+                ele_kikan_val2 = Math.Ceiling((input_val * dt6(0).next_year_money) / year_count)
             End If
 
             i = 0
@@ -390,9 +392,9 @@ Partial Public Class Form1
                 before_kikan_add0 = (1 + (edu_up_per_val1 / 100)) ^ i * ele_kikan_val2
             End If
 
-            ' For a child not yet at school, this block overwrites whatever a grade block set.
-            ' Growth then starts at the number of years until entry instead of 0.
-            If dt10(0).sch_status_mno = "" Then
+            ' For a child not yet at elementary school, this block overwrites whatever a grade
+            ' block set. Growth then starts at the number of years until entry instead of 0.
+            If dt10(0).sch_status_mno = "" Or dt10(0).sch_status_mno = "幼稚園" Then
                 Dim year_no As Double
                 If (dt4(0).Isfam_birthdayNull = False) Then
 
