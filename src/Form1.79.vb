@@ -57,6 +57,8 @@ Partial Public Class Form1
         Dim schoolyyyy As Integer
         Dim minyear As Double
         Dim middayv As Double
+        Dim input_val As Double
+        Double.TryParse(maininc_chi_edu_mid_school_val1.Text, input_val)
         Dim i As Integer
         ' Without a master row for this school, nothing is computed or written, though the save
         ' above has already run.
@@ -71,7 +73,7 @@ Partial Public Class Form1
                     ' For a pupil already past grade 1, the entered amount is the remaining cost,
                     ' split evenly over the remaining years and rounded up. Example: school_age 3,
                     ' grade 2 and amount 500001 give 2 years of 250001 each.
-                    y = Math.Ceiling(maininc_chi_edu_mid_school_val1.Text / (edu_mstDataTable(0).school_age - (Eme_chi_edu_tbl3_1DataTable(0).sch_status_grade) + 1))
+                    y = Math.Ceiling(input_val / (edu_mstDataTable(0).school_age - (Eme_chi_edu_tbl3_1DataTable(0).sch_status_grade) + 1))
                     x = y
 
                 Else
@@ -81,10 +83,8 @@ Partial Public Class Form1
                     ' next year money. Example: first 400, next 300 and age 3 give middayv 1000,
                     ' so an amount of 1000000 gives x 400000 and y 300000.
                     middayv = edu_mstDataTable(0).first_year_money + (edu_mstDataTable(0).next_year_money * (edu_mstDataTable(0).school_age - 1))
-                    ' The text box value is converted implicitly, so non-numeric text throws
-                    ' InvalidCastException.
-                    x = Math.Ceiling((maininc_chi_edu_mid_school_val1.Text * edu_mstDataTable(0).first_year_money) / middayv)
-                    y = Math.Ceiling((maininc_chi_edu_mid_school_val1.Text * edu_mstDataTable(0).next_year_money) / middayv)
+                    x = Math.Ceiling((input_val * edu_mstDataTable(0).first_year_money) / middayv)
+                    y = Math.Ceiling((input_val * edu_mstDataTable(0).next_year_money) / middayv)
 
                 End If
             ElseIf Eme_chi_edu_tbl3_1DataTable(0).sch_status_mno = "大学" Or Eme_chi_edu_tbl3_1DataTable(0).sch_status_mno = "高校" Then
@@ -94,8 +94,8 @@ Partial Public Class Form1
                 y = x
             Else
                 middayv = edu_mstDataTable(0).first_year_money + (edu_mstDataTable(0).next_year_money * (edu_mstDataTable(0).school_age - 1))
-                x = Math.Ceiling((maininc_chi_edu_mid_school_val1.Text * edu_mstDataTable(0).first_year_money) / middayv)
-                y = Math.Ceiling((maininc_chi_edu_mid_school_val1.Text * edu_mstDataTable(0).next_year_money) / middayv)
+                x = Math.Ceiling((input_val * edu_mstDataTable(0).first_year_money) / middayv)
+                y = Math.Ceiling((input_val * edu_mstDataTable(0).next_year_money) / middayv)
 
             End If
 
@@ -149,7 +149,7 @@ Partial Public Class Form1
 
 
 
-            If Eme_chi_edu_tbl3_1DataTable(0).sch_status_mno = "" Or Eme_chi_edu_tbl3_1DataTable(0).sch_status_mno = "小学校" Then
+            If Eme_chi_edu_tbl3_1DataTable(0).sch_status_mno = "" Or Eme_chi_edu_tbl3_1DataTable(0).sch_status_mno = "幼稚園" Or Eme_chi_edu_tbl3_1DataTable(0).sch_status_mno = "小学校" Then
 
 
                 ' With a null birthday, minyear keeps its initial 0, so the offset is 13, or 14
@@ -271,6 +271,8 @@ Partial Public Class Form1
         Dim schoolyyyy As Integer
         Dim minyear As Double
         Dim middayv As Double
+        Dim input_val As Double
+        Double.TryParse(maininc_chi_edu_high_school_val1.Text, input_val)
         Dim i As Integer
         If edu_mstDataTable.Rows.Count > 0 Then
 
@@ -280,14 +282,14 @@ Partial Public Class Form1
 
                 If Eme_chi_edu_tbl3_1DataTable(0).sch_status_grade <> 1 Then
 
-                    y = Math.Ceiling(maininc_chi_edu_high_school_val1.Text / (edu_mstDataTable(0).school_age - (Eme_chi_edu_tbl3_1DataTable(0).sch_status_grade) + 1))
+                    y = Math.Ceiling(input_val / (edu_mstDataTable(0).school_age - (Eme_chi_edu_tbl3_1DataTable(0).sch_status_grade) + 1))
                     x = y
 
                 Else
 
                     middayv = edu_mstDataTable(0).first_year_money + (edu_mstDataTable(0).next_year_money * (edu_mstDataTable(0).school_age - 1))
-                    x = Math.Ceiling((maininc_chi_edu_high_school_val1.Text * edu_mstDataTable(0).first_year_money) / middayv)
-                    y = Math.Ceiling((maininc_chi_edu_high_school_val1.Text * edu_mstDataTable(0).next_year_money) / middayv)
+                    x = Math.Ceiling((input_val * edu_mstDataTable(0).first_year_money) / middayv)
+                    y = Math.Ceiling((input_val * edu_mstDataTable(0).next_year_money) / middayv)
 
                 End If
             ElseIf Eme_chi_edu_tbl3_1DataTable(0).sch_status_mno = "大学" Then
@@ -297,8 +299,8 @@ Partial Public Class Form1
                 y = x
             Else
                 middayv = edu_mstDataTable(0).first_year_money + (edu_mstDataTable(0).next_year_money * (edu_mstDataTable(0).school_age - 1))
-                x = Math.Ceiling((maininc_chi_edu_high_school_val1.Text * edu_mstDataTable(0).first_year_money) / middayv)
-                y = Math.Ceiling((maininc_chi_edu_high_school_val1.Text * edu_mstDataTable(0).next_year_money) / middayv)
+                x = Math.Ceiling((input_val * edu_mstDataTable(0).first_year_money) / middayv)
+                y = Math.Ceiling((input_val * edu_mstDataTable(0).next_year_money) / middayv)
 
             End If
 
@@ -349,7 +351,7 @@ Partial Public Class Form1
 
             ' Children not yet in high school get the year offset. This includes those in middle
             ' school, unlike the middle school handler.
-            If Eme_chi_edu_tbl3_1DataTable(0).sch_status_mno = "" Or Eme_chi_edu_tbl3_1DataTable(0).sch_status_mno = "小学校" Or Eme_chi_edu_tbl3_1DataTable(0).sch_status_mno = "中学校" Then
+            If Eme_chi_edu_tbl3_1DataTable(0).sch_status_mno = "" Or Eme_chi_edu_tbl3_1DataTable(0).sch_status_mno = "幼稚園" Or Eme_chi_edu_tbl3_1DataTable(0).sch_status_mno = "小学校" Or Eme_chi_edu_tbl3_1DataTable(0).sch_status_mno = "中学校" Then
 
                 If Fam_stru_tblDataTable(0).Isfam_birthdayNull = False Then
                     Dim strval As String = Fam_stru_tblDataTable(0).fam_birthday
