@@ -353,6 +353,8 @@ Partial Public Class Form1
         Dim fam_stru_tbl1_birth_ymd As String
         ' The age stays 0 unless the not-yet-enrolled block below sets it.
         Dim fam_stru_tbl1_age As Double
+        Dim input_val As Double
+        Double.TryParse(maininc_chi_edu_ele_school_val2.Text, input_val)
 
         '学校年数掛ける教育費の額
         Dim school_age_val As String = "小学校" & eme_chi_edu_tbl3_2_data(0).ele_school_mno
@@ -369,10 +371,8 @@ Partial Public Class Form1
                 If Not eme_chi_edu_tbl3_2_data(0).sch_status_grade = 1 Then
                     ' The remaining years include the current one, and the entry is split evenly
                     ' over them. It is rounded up so the shares never fall short of the entry.
-                    ' Example: 500000 entered, school_age 6, grade 4: 3 years at 166667 each. The
-                    ' text is converted implicitly, so empty or non-numeric text raises an
-                    ' exception.
-                    value_val = Math.Ceiling(maininc_chi_edu_ele_school_val2.Text / Convert.ToDouble(edu_snb_data(0).school_age - eme_chi_edu_tbl3_2_data(0).sch_status_grade + 1))
+                    ' Example: 500000 entered, school_age 6, grade 4: 3 years at 166667 each.
+                    value_val = Math.Ceiling(input_val / Convert.ToDouble(edu_snb_data(0).school_age - eme_chi_edu_tbl3_2_data(0).sch_status_grade + 1))
                     next_val = value_val
                 Else
                     ' In first grade, the entry is split in proportion to the master's first-year
@@ -380,8 +380,8 @@ Partial Public Class Form1
                     ' 100000 and school_age 6 give all_val 650000. With 1300000 entered, the first
                     ' year gets 300000 and each of the other five gets 200000.
                     all_val = Convert.ToDouble(edu_snb_data(0).first_year_money + (edu_snb_data(0).next_year_money * (edu_snb_data(0).school_age - 1)))
-                    value_val = Math.Ceiling(maininc_chi_edu_ele_school_val2.Text * Convert.ToDouble(edu_snb_data(0).first_year_money) / all_val)
-                    next_val = Math.Ceiling(maininc_chi_edu_ele_school_val2.Text * Convert.ToDouble(edu_snb_data(0).next_year_money) / all_val)
+                    value_val = Math.Ceiling(input_val * Convert.ToDouble(edu_snb_data(0).first_year_money) / all_val)
+                    next_val = Math.Ceiling(input_val * Convert.ToDouble(edu_snb_data(0).next_year_money) / all_val)
                 End If
             ElseIf eme_chi_edu_tbl3_2_data(0).sch_status_mno = "大学" Or eme_chi_edu_tbl3_2_data(0).sch_status_mno = "高校" Or eme_chi_edu_tbl3_2_data(0).sch_status_mno = "中学校" Then
                 ' A child already in a later school has no cost left here, so every slot ends at
@@ -392,8 +392,8 @@ Partial Public Class Form1
                 ' Any other status, including empty for a child not yet enrolled, is split the
                 ' same way as first grade.
                 all_val = Convert.ToDouble(edu_snb_data(0).first_year_money + (edu_snb_data(0).next_year_money * (edu_snb_data(0).school_age - 1)))
-                value_val = Math.Ceiling(maininc_chi_edu_ele_school_val2.Text * Convert.ToDouble(edu_snb_data(0).first_year_money) / all_val)
-                next_val = Math.Ceiling(maininc_chi_edu_ele_school_val2.Text * Convert.ToDouble(edu_snb_data(0).next_year_money) / all_val)
+                value_val = Math.Ceiling(input_val * Convert.ToDouble(edu_snb_data(0).first_year_money) / all_val)
+                next_val = Math.Ceiling(input_val * Convert.ToDouble(edu_snb_data(0).next_year_money) / all_val)
 
             End If
 
@@ -546,7 +546,7 @@ Partial Public Class Form1
 
             End If
 
-            If eme_chi_edu_tbl3_2_data(0).sch_status_mno = "" Then
+            If eme_chi_edu_tbl3_2_data(0).sch_status_mno = "" Or eme_chi_edu_tbl3_2_data(0).sch_status_mno = "幼稚園" Then
                 If Not fam_stru_tbl1_data(0).Isfam_birthdayNull Then
                     Dim fam_stru_tbl1_birth_data = fam_stru_tbl1_data(0).fam_birthday
                     Dim fam_stru_tbl1_ymd = Split(fam_stru_tbl1_birth_data, "/")
