@@ -46,6 +46,8 @@ Partial Public Class Form1
         edu_mstDt = Me.Edu_mstTableAdapter.GetData(ele_school)
 
         Dim money_diff1_ele As Double
+        Dim input_val As Double
+        Double.TryParse(maininc_chi_edu_ele_school_val3.Text, input_val)
 
         ' Without a master row nothing is computed, saved or redisplayed.
         If edu_mstDt.Rows.Count > 0 Then
@@ -54,9 +56,8 @@ Partial Public Class Form1
                 If eme_chi_edu_tbl2_Dt(0).sch_status_grade <> 1 Then
                     ' Past first grade the entry is spread evenly over the grades left, counting
                     ' the current one. Example: 300000 with school_age 6 in grade 4 gives 3 years
-                    ' of 100000. The text converts implicitly, so empty or non-numeric text
-                    ' throws.
-                    money_diff1_ele = Math.Ceiling(maininc_chi_edu_ele_school_val3.Text / (edu_mstDt(0).school_age - eme_chi_edu_tbl2_Dt(0).sch_status_grade + 1))
+                    ' of 100000.
+                    money_diff1_ele = Math.Ceiling(input_val / (edu_mstDt(0).school_age - eme_chi_edu_tbl2_Dt(0).sch_status_grade + 1))
                     money_diff = money_diff1_ele
                 Else
                     ' Weighted split: the first year carries first_year_money and each later year
@@ -65,8 +66,8 @@ Partial Public Class Form1
                     ' each later year. Both shares round up, so their sum can exceed the entry.
                     money_next = edu_mstDt(0).first_year_money + edu_mstDt(0).next_year_money * (edu_mstDt(0).school_age - 1)
 
-                    money_diff1_ele = Math.Ceiling(maininc_chi_edu_ele_school_val3.Text * edu_mstDt(0).first_year_money / money_next)
-                    money_diff = Math.Ceiling(maininc_chi_edu_ele_school_val3.Text * edu_mstDt(0).next_year_money / money_next)
+                    money_diff1_ele = Math.Ceiling(input_val * edu_mstDt(0).first_year_money / money_next)
+                    money_diff = Math.Ceiling(input_val * edu_mstDt(0).next_year_money / money_next)
 
                 End If
             ElseIf eme_chi_edu_tbl2_Dt(0).sch_status_mno = "大学" Or eme_chi_edu_tbl2_Dt(0).sch_status_mno = "高校" Or eme_chi_edu_tbl2_Dt(0).sch_status_mno = "中学校" Then
@@ -75,8 +76,8 @@ Partial Public Class Form1
             Else
                 money_next = edu_mstDt(0).first_year_money + edu_mstDt(0).next_year_money * (edu_mstDt(0).school_age - 1)
 
-                money_diff1_ele = Math.Ceiling(maininc_chi_edu_ele_school_val3.Text * edu_mstDt(0).first_year_money / money_next)
-                money_diff = Math.Ceiling(maininc_chi_edu_ele_school_val3.Text * edu_mstDt(0).next_year_money / money_next)
+                money_diff1_ele = Math.Ceiling(input_val * edu_mstDt(0).first_year_money / money_next)
+                money_diff = Math.Ceiling(input_val * edu_mstDt(0).next_year_money / money_next)
 
             End If
 
@@ -175,7 +176,7 @@ Partial Public Class Form1
                 ymp6 = (1 + budget_up1 / 100) ^ post_month * money_diff
             End If
 
-            If eme_chi_edu_tbl2_Dt(0).sch_status_mno = "" Then
+            If eme_chi_edu_tbl2_Dt(0).sch_status_mno = "" Or eme_chi_edu_tbl2_Dt(0).sch_status_mno = "幼稚園" Then
 
                 ' Without a birthday age_stru stays 0, so the first-grade exponent is 7, or 8 when
                 ' the base date falls on or before April 1.
