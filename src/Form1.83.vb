@@ -41,6 +41,8 @@ Partial Public Class Form1
         Dim mid_val1 As Double
         Dim mid_val As Double
         Dim base_d_val As Double
+        Dim input_val As Double
+        Double.TryParse(maininc_chi_edu_ele_school_val4.Text, input_val)
 
 
         Dim ele_school_str As String = "小学校" & Eme_chi_edu_tbl3_4DataTable1.Item(0).ele_school_mno
@@ -56,7 +58,7 @@ Partial Public Class Form1
                     ' Already in elementary school past grade 1: the cost is split evenly over the
                     ' remaining years, rounded up. Example: 600000 at grade 3 of 6 years gives
                     ' 600000 / 4 = 150000 per year.
-                    mid_val = Math.Ceiling(CDbl(maininc_chi_edu_ele_school_val4.Text) / (Edu_mstDataTable1.Item(0).school_age - Eme_chi_edu_tbl3_4DataTable1(0).sch_status_grade + 1))
+                    mid_val = Math.Ceiling(input_val / (Edu_mstDataTable1.Item(0).school_age - Eme_chi_edu_tbl3_4DataTable1(0).sch_status_grade + 1))
                     mid_val1 = mid_val
                 Else
 
@@ -66,8 +68,8 @@ Partial Public Class Form1
                     ' first year and 96000 for each later year. Rounding up can make the six years
                     ' sum to slightly more than the entered cost.
                     base_d_val = Edu_mstDataTable1.Item(0).first_year_money + (Edu_mstDataTable1.Item(0).next_year_money * (Edu_mstDataTable1.Item(0).school_age - 1))
-                    mid_val = Math.Ceiling(CDbl(maininc_chi_edu_ele_school_val4.Text) * Edu_mstDataTable1.Item(0).first_year_money / base_d_val)
-                    mid_val1 = Math.Ceiling(CDbl(maininc_chi_edu_ele_school_val4.Text) * Edu_mstDataTable1.Item(0).next_year_money / base_d_val)
+                    mid_val = Math.Ceiling(input_val * Edu_mstDataTable1.Item(0).first_year_money / base_d_val)
+                    mid_val1 = Math.Ceiling(input_val * Edu_mstDataTable1.Item(0).next_year_money / base_d_val)
 
                 End If
 
@@ -80,8 +82,8 @@ Partial Public Class Form1
 
             Else
                 base_d_val = Edu_mstDataTable1.Item(0).first_year_money + (Edu_mstDataTable1.Item(0).next_year_money * (Edu_mstDataTable1.Item(0).school_age - 1))
-                mid_val = Math.Ceiling(CDbl(maininc_chi_edu_ele_school_val4.Text) * Edu_mstDataTable1.Item(0).first_year_money / base_d_val)
-                mid_val1 = Math.Ceiling(CDbl(maininc_chi_edu_ele_school_val4.Text) * Edu_mstDataTable1.Item(0).next_year_money / base_d_val)
+                mid_val = Math.Ceiling(input_val * Edu_mstDataTable1.Item(0).first_year_money / base_d_val)
+                mid_val1 = Math.Ceiling(input_val * Edu_mstDataTable1.Item(0).next_year_money / base_d_val)
 
             End If
 
