@@ -85,8 +85,8 @@ Partial Public Class Form1
             ' more. Grades already passed stay 0.
             i = 0
             ' These blocks test only the grade. For 中学校, 高校 or 大学 they write zeros, because
-            ' valmoney2 is 0. If the grade is outside 1 to 6 and the status is not empty, all
-            ' twelve values stay 0.
+            ' valmoney2 is 0. If the grade is outside 1 to 6 and the status is neither empty nor
+            ' 幼稚園, all twelve values stay 0.
             If edu_tbl3_5(0).sch_status_grade = 6 Then    '学年
                 val1 = 0 : upval1 = 0 : val2 = 0 : upval2 = 0 : val3 = 0 : upval3 = 0 : val4 = 0 : upval4 = 0 : val5 = 0 : upval5 = 0 : i = i : val6 = valmoney2
                 upval6 = (1 + edu_up_per / 100) ^ i * valmoney2      '1年後($)
@@ -147,7 +147,7 @@ Partial Public Class Form1
                 i = i + 1 : val6 = valmoney2                        '学年
                 upval6 = (1 + edu_up_per / 100) ^ i * valmoney2     '5年後($)
             End If
-            If edu_tbl3_5(0).sch_status_mno = "" Then
+            If edu_tbl3_5(0).sch_status_mno = "" Or edu_tbl3_5(0).sch_status_mno = "幼稚園" Then
                 If Not fam_stru_tbl(0).Isfam_birthdayNull Then
                     Dim nintendo As String() = Split(fam_stru_tbl(0).fam_birthday, "/")
                     nintendo_day = base_date(0) - nintendo(0)
