@@ -46,6 +46,8 @@ Partial Public Class Form1
         Dim first_year_ele As Double
         Dim next_year_ele As Double
         Dim chi_amount1 As Double
+        Dim input_val As Double
+        Double.TryParse(maininc_chi_edu_ele_school_val7.Text, input_val)
 
         Dim school_no1 As String
         ' The master key is "小学校" followed by ele_school_mno.
@@ -82,9 +84,7 @@ Partial Public Class Form1
                 ' Mid-course, the cost is spread evenly over the remaining years and rounded up.
                 ' For example, 600000 with school_age 6 and grade 3 gives 4 years of 150000 each.
                 If Eme_chi_edu_tbl1_7(0).sch_status_grade <> 1 Then
-                    ' The text box value is converted to a number implicitly; non-numeric text
-                    ' throws InvalidCastException.
-                    first_year_ele = Ceiling(maininc_chi_edu_ele_school_val7.Text / ((edu_mst(0).school_age - Eme_chi_edu_tbl1_7(0).sch_status_grade) + 1))
+                    first_year_ele = Ceiling(input_val / ((edu_mst(0).school_age - Eme_chi_edu_tbl1_7(0).sch_status_grade) + 1))
                     next_year_ele = first_year_ele
                 Else
                     ' For the first grade, the cost is split in proportion to the master's
@@ -92,8 +92,8 @@ Partial Public Class Form1
                     ' school_age 6, chi_amount1 is 350, and 350000 gives 100000 then 50000 a year.
                     ' Because of Ceiling, the yearly sum can exceed the input by up to 1 per year.
                     chi_amount1 = edu_mst(0).first_year_money + edu_mst(0).next_year_money * (edu_mst(0).school_age - 1)
-                    first_year_ele = Ceiling(maininc_chi_edu_ele_school_val7.Text * edu_mst(0).first_year_money / chi_amount1)
-                    next_year_ele = Ceiling(maininc_chi_edu_ele_school_val7.Text * edu_mst(0).next_year_money / chi_amount1)
+                    first_year_ele = Ceiling(input_val * edu_mst(0).first_year_money / chi_amount1)
+                    next_year_ele = Ceiling(input_val * edu_mst(0).next_year_money / chi_amount1)
                 End If
             ElseIf Eme_chi_edu_tbl1_7(0).sch_status_mno = "大学" Or Eme_chi_edu_tbl1_7(0).sch_status_mno = "高校" Or Eme_chi_edu_tbl1_7(0).sch_status_mno = "中学校" Then
                 ' Already past elementary school, so every yearly amount becomes 0.
@@ -103,8 +103,8 @@ Partial Public Class Form1
                 ' Any other status, including blank, uses the same proportional split as the first
                 ' grade.
                 chi_amount1 = edu_mst(0).first_year_money + edu_mst(0).next_year_money * (edu_mst(0).school_age - 1)
-                first_year_ele = Ceiling(maininc_chi_edu_ele_school_val7.Text * edu_mst(0).first_year_money / chi_amount1)
-                next_year_ele = Ceiling(maininc_chi_edu_ele_school_val7.Text * edu_mst(0).next_year_money / chi_amount1)
+                first_year_ele = Ceiling(input_val * edu_mst(0).first_year_money / chi_amount1)
+                next_year_ele = Ceiling(input_val * edu_mst(0).next_year_money / chi_amount1)
             End If
 
             ' i is the number of years after the base date; a year's raised amount is (1 +
@@ -242,9 +242,9 @@ Partial Public Class Form1
 
             End If
 
-            ' With no school status, this block overwrites all six years set by the grade blocks
-            ' above, and the exponent starts at the number of years until entry.
-            If Eme_chi_edu_tbl1_7(0).sch_status_mno = "" Then
+            ' With no school status or 幼稚園, this block overwrites all six years set by the grade
+            ' blocks above, and the exponent starts at the number of years until entry.
+            If Eme_chi_edu_tbl1_7(0).sch_status_mno = "" Or Eme_chi_edu_tbl1_7(0).sch_status_mno = "幼稚園" Then
 
                 If Not (fam_stru_tbl(0).Isfam_birthdayNull()) Then
 
