@@ -40,6 +40,8 @@ Partial Public Class Form1
         Dim first_val As Double
         Dim next_val As Double
         Dim deno As Double
+        Dim input_val As Double
+        Double.TryParse(maininc_chi_edu_ele_school_val8.Text, input_val)
 
         ' The master row is looked up by the school label joined to the child's ele_school_mno. If
         ' no row is found, nothing is calculated or saved beyond the save above.
@@ -51,17 +53,16 @@ Partial Public Class Form1
                     ' The child is already past grade 1, so the entered amount is split evenly
                     ' over the remaining years, including the current one. Example: school_age 6,
                     ' grade 4 gives 3 years. Ceiling rounds each year up, so 100,000 gives 33,334
-                    ' a year and 100,002 in total. The text must convert to a number; empty text
-                    ' throws.
-                    first_val = Ceiling(maininc_chi_edu_ele_school_val8.Text / ToDouble(edu_in_elemental_tbl(0).school_age - eme_chi_edu_tbl3_8_Table(0).sch_status_grade + 1))
+                    ' a year and 100,002 in total.
+                    first_val = Ceiling(input_val / ToDouble(edu_in_elemental_tbl(0).school_age - eme_chi_edu_tbl3_8_Table(0).sch_status_grade + 1))
                     next_val = first_val
                 Else
                     ' The entered amount is split in proportion to the master's first-year and
                     ' later-year amounts. Example: first 150, next 100 and school_age 6 give deno
                     ' 650. An entry of 650,000 then yields first_val 150,000 and next_val 100,000.
                     deno = ToDouble(edu_in_elemental_tbl(0).first_year_money + edu_in_elemental_tbl(0).next_year_money * (edu_in_elemental_tbl(0).school_age - 1))
-                    first_val = Ceiling(maininc_chi_edu_ele_school_val8.Text * ToDouble(edu_in_elemental_tbl(0).first_year_money) / deno)
-                    next_val = Ceiling(maininc_chi_edu_ele_school_val8.Text * ToDouble(edu_in_elemental_tbl(0).next_year_money) / deno)
+                    first_val = Ceiling(input_val * ToDouble(edu_in_elemental_tbl(0).first_year_money) / deno)
+                    next_val = Ceiling(input_val * ToDouble(edu_in_elemental_tbl(0).next_year_money) / deno)
                 End If
             ElseIf eme_chi_edu_tbl3_8_Table(0).sch_status_mno = "大学" Or eme_chi_edu_tbl3_8_Table(0).sch_status_mno = "高校" Or eme_chi_edu_tbl3_8_Table(0).sch_status_mno = "中学校" Then
                 first_val = 0
@@ -70,8 +71,8 @@ Partial Public Class Form1
                 ' Any other status, including empty, uses the same weighted split as a first
                 ' grader.
                 deno = ToDouble(edu_in_elemental_tbl(0).first_year_money + edu_in_elemental_tbl(0).next_year_money * (edu_in_elemental_tbl(0).school_age - 1))
-                first_val = Ceiling(maininc_chi_edu_ele_school_val8.Text * ToDouble(edu_in_elemental_tbl(0).first_year_money) / deno)
-                next_val = Ceiling(maininc_chi_edu_ele_school_val8.Text * ToDouble(edu_in_elemental_tbl(0).next_year_money) / deno)
+                first_val = Ceiling(input_val * ToDouble(edu_in_elemental_tbl(0).first_year_money) / deno)
+                next_val = Ceiling(input_val * ToDouble(edu_in_elemental_tbl(0).next_year_money) / deno)
             End If
             Dim exp As Double = 0
             Dim ele6_upval As Double
@@ -289,6 +290,8 @@ Partial Public Class Form1
         Dim first_val As Double
         Dim next_val As Double
         Dim deno As Double
+        Dim input_val As Double
+        Double.TryParse(maininc_chi_edu_mid_school_val2.Text, input_val)
 
         Dim edu_in_elemental_tbl As moneyDataSet.edu_mstDataTable = Edu_mstTableAdapter.GetData("中学校" & eme_chi_edu_tbl3_2_Table(0).mid_school_mno)
         If edu_in_elemental_tbl.Rows.Count > 0 Then
@@ -297,12 +300,12 @@ Partial Public Class Form1
             ' years, rounded up per year.
             If eme_chi_edu_tbl3_2_Table(0).sch_status_mno = "中学校" Then
                 If (eme_chi_edu_tbl3_2_Table(0).sch_status_grade <> 1) Then
-                    first_val = Ceiling(maininc_chi_edu_mid_school_val2.Text / ToDouble(edu_in_elemental_tbl(0).school_age - eme_chi_edu_tbl3_2_Table(0).sch_status_grade + 1))
+                    first_val = Ceiling(input_val / ToDouble(edu_in_elemental_tbl(0).school_age - eme_chi_edu_tbl3_2_Table(0).sch_status_grade + 1))
                     next_val = first_val
                 Else
                     deno = ToDouble(edu_in_elemental_tbl(0).first_year_money + edu_in_elemental_tbl(0).next_year_money * (edu_in_elemental_tbl(0).school_age - 1))
-                    first_val = Ceiling(maininc_chi_edu_mid_school_val2.Text * ToDouble(edu_in_elemental_tbl(0).first_year_money) / deno)
-                    next_val = Ceiling(maininc_chi_edu_mid_school_val2.Text * ToDouble(edu_in_elemental_tbl(0).next_year_money) / deno)
+                    first_val = Ceiling(input_val * ToDouble(edu_in_elemental_tbl(0).first_year_money) / deno)
+                    next_val = Ceiling(input_val * ToDouble(edu_in_elemental_tbl(0).next_year_money) / deno)
                 End If
             ElseIf eme_chi_edu_tbl3_2_Table(0).sch_status_mno = "大学" Or eme_chi_edu_tbl3_2_Table(0).sch_status_mno = "高校" Then
                 first_val = 0
@@ -311,8 +314,8 @@ Partial Public Class Form1
                 ' Any other status, including empty or elementary school, uses the weighted split
                 ' from the master amounts.
                 deno = ToDouble(edu_in_elemental_tbl(0).first_year_money + edu_in_elemental_tbl(0).next_year_money * (edu_in_elemental_tbl(0).school_age - 1))
-                first_val = Ceiling(maininc_chi_edu_mid_school_val2.Text * ToDouble(edu_in_elemental_tbl(0).first_year_money) / deno)
-                next_val = Ceiling(maininc_chi_edu_mid_school_val2.Text * ToDouble(edu_in_elemental_tbl(0).next_year_money) / deno)
+                first_val = Ceiling(input_val * ToDouble(edu_in_elemental_tbl(0).first_year_money) / deno)
+                next_val = Ceiling(input_val * ToDouble(edu_in_elemental_tbl(0).next_year_money) / deno)
             End If
             Dim exp As Double = 0
             Dim mid3_upval As Double
@@ -353,10 +356,10 @@ Partial Public Class Form1
                 mid3_val = next_val
                 mid3_upval = Pow(ToDouble(1 + edui_up_per / 100), exp) * next_val
             End If
-            ' This block also runs when the status is elementary school. It then replaces whatever
-            ' the grade branches set, because a child still in elementary school has not reached
+            ' This block also runs when the status is kindergarten or elementary school. It then
+            ' replaces whatever the grade branches set, because such a child has not reached
             ' middle school yet.
-            If eme_chi_edu_tbl3_2_Table(0).sch_status_mno = "" Or eme_chi_edu_tbl3_2_Table(0).sch_status_mno = "小学校" Then
+            If eme_chi_edu_tbl3_2_Table(0).sch_status_mno = "" Or eme_chi_edu_tbl3_2_Table(0).sch_status_mno = "幼稚園" Or eme_chi_edu_tbl3_2_Table(0).sch_status_mno = "小学校" Then
                 Dim nen_sa As Double
                 If (fam_fs_bd_Table(0).Isfam_birthdayNull() = False) Then
                     Dim birth_day_Str As String = fam_fs_bd_Table(0).fam_birthday
