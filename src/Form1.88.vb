@@ -29,6 +29,8 @@ Partial Public Class Form1
         Dim mid_sch_inf = Edu_mstTableAdapter.GetData(mid_school_name)
 
         Dim mid_mn_val, mid_gr_val, mid_money, up_year, mid_first_val, mid_next_val, mid_last_val, first_hi, next_year_hi, total_hi As Double
+        Dim input_val As Double
+        Double.TryParse(maininc_chi_edu_mid_school_val3.Text, input_val)
 
         Dim age As Double, sotsu As Integer
         ' With no master row for this school, the entry stays saved, but no yearly amounts or
@@ -39,7 +41,7 @@ Partial Public Class Form1
                 If ste(0).sch_status_grade <> 1 Then
                     ' Partway through the course, the entry is spread evenly over the years left.
                     ' School_age 3 and grade 2 divide by 2, so 300001 gives 150001 per year.
-                    mid_gr_val = Math.Ceiling(maininc_chi_edu_mid_school_val3.Text / (mid_sch_inf(0).school_age - ste(0).sch_status_grade + 1))
+                    mid_gr_val = Math.Ceiling(input_val / (mid_sch_inf(0).school_age - ste(0).sch_status_grade + 1))
                     mid_mn_val = mid_gr_val
                 Else
                     ' This is the master cost for the whole course, and the entry is split in the
@@ -49,9 +51,9 @@ Partial Public Class Form1
                     mid_money = mid_sch_inf(0).first_year_money + (mid_sch_inf(0).next_year_money * (mid_sch_inf(0).school_age - 1))
                     ' Each share is rounded up to a whole yen, so the yearly amounts can add up to
                     ' slightly more than the entry.
-                    mid_gr_val = Math.Ceiling(maininc_chi_edu_mid_school_val3.Text * mid_sch_inf(0).first_year_money / (mid_money))
+                    mid_gr_val = Math.Ceiling(input_val * mid_sch_inf(0).first_year_money / (mid_money))
 
-                    mid_mn_val = Math.Ceiling(maininc_chi_edu_mid_school_val3.Text * mid_sch_inf(0).next_year_money / (mid_money))
+                    mid_mn_val = Math.Ceiling(input_val * mid_sch_inf(0).next_year_money / (mid_money))
                 End If
             ElseIf ste(0).sch_status_mno = "大学" Or ste(0).sch_status_mno = "高校" Then
                 ' The child is already past middle school, so nothing is left to pay.
@@ -59,8 +61,8 @@ Partial Public Class Form1
                 mid_mn_val = mid_gr_val
             Else
                 mid_money = mid_sch_inf(0).first_year_money + (mid_sch_inf(0).next_year_money * (mid_sch_inf(0).school_age - 1))
-                mid_gr_val = Math.Ceiling(maininc_chi_edu_mid_school_val3.Text * mid_sch_inf(0).first_year_money / (mid_money))
-                mid_mn_val = Math.Ceiling(maininc_chi_edu_mid_school_val3.Text * mid_sch_inf(0).next_year_money / (mid_money))
+                mid_gr_val = Math.Ceiling(input_val * mid_sch_inf(0).first_year_money / (mid_money))
+                mid_mn_val = Math.Ceiling(input_val * mid_sch_inf(0).next_year_money / (mid_money))
             End If
 
             up_year = 0
@@ -103,9 +105,9 @@ Partial Public Class Form1
                 total_hi = (1 + (increase_up / 100)) ^ (up_year) * mid_mn_val
 
             End If
-            ' This runs after the grade blocks and overwrites all six values, so an elementary
-            ' child's own grade 1 to 3 has no effect on the result.
-            If ste(0).sch_status_mno = "" Or ste(0).sch_status_mno = "小学校" Then
+            ' This runs after the grade blocks and overwrites all six values, so a kindergarten or
+            ' elementary child's own grade 1 to 3 has no effect on the result.
+            If ste(0).sch_status_mno = "" Or ste(0).sch_status_mno = "幼稚園" Or ste(0).sch_status_mno = "小学校" Then
                 ' With no birthday the age stays 0, so sotsu becomes 13, or 14 after the base-date
                 ' adjustment below.
                 If Not child_edu_fst(0).Isfam_birthdayNull() Then
@@ -191,27 +193,29 @@ Partial Public Class Form1
         Dim mid_sch_inf = Edu_mstTableAdapter.GetData(mid_school_name)
 
         Dim mid_mn_val, mid_gr_val, mid_money, up_year, mid_first_val, mid_next_val, mid_last_val, first_hi, next_year_hi, total_hi As Double
+        Dim input_val As Double
+        Double.TryParse(maininc_chi_edu_mid_school_val4.Text, input_val)
 
         Dim age As Double, sotsu As Integer
 
         If mid_sch_inf.Rows.Count > 0 Then
             If ste(0).sch_status_mno = "中学校" Then
                 If ste(0).sch_status_grade <> 1 Then
-                    mid_gr_val = Math.Ceiling(maininc_chi_edu_mid_school_val4.Text / (mid_sch_inf(0).school_age - ste(0).sch_status_grade + 1))
+                    mid_gr_val = Math.Ceiling(input_val / (mid_sch_inf(0).school_age - ste(0).sch_status_grade + 1))
                     mid_mn_val = mid_gr_val
                 Else
                     mid_money = mid_sch_inf(0).first_year_money + (mid_sch_inf(0).next_year_money * (mid_sch_inf(0).school_age - 1))
-                    mid_gr_val = Math.Ceiling(maininc_chi_edu_mid_school_val4.Text * mid_sch_inf(0).first_year_money / (mid_money))
+                    mid_gr_val = Math.Ceiling(input_val * mid_sch_inf(0).first_year_money / (mid_money))
 
-                    mid_mn_val = Math.Ceiling(maininc_chi_edu_mid_school_val4.Text * mid_sch_inf(0).next_year_money / (mid_money))
+                    mid_mn_val = Math.Ceiling(input_val * mid_sch_inf(0).next_year_money / (mid_money))
                 End If
             ElseIf ste(0).sch_status_mno = "大学" Or ste(0).sch_status_mno = "高校" Then
                 mid_gr_val = 0
                 mid_mn_val = mid_gr_val
             Else
                 mid_money = mid_sch_inf(0).first_year_money + (mid_sch_inf(0).next_year_money * (mid_sch_inf(0).school_age - 1))
-                mid_gr_val = Math.Ceiling(maininc_chi_edu_mid_school_val4.Text * mid_sch_inf(0).first_year_money / (mid_money))
-                mid_mn_val = Math.Ceiling(maininc_chi_edu_mid_school_val4.Text * mid_sch_inf(0).next_year_money / (mid_money))
+                mid_gr_val = Math.Ceiling(input_val * mid_sch_inf(0).first_year_money / (mid_money))
+                mid_mn_val = Math.Ceiling(input_val * mid_sch_inf(0).next_year_money / (mid_money))
             End If
 
             up_year = 0
@@ -250,7 +254,7 @@ Partial Public Class Form1
                 total_hi = (1 + (increase_up / 100)) ^ (up_year) * mid_mn_val
 
             End If
-            If ste(0).sch_status_mno = "" Or ste(0).sch_status_mno = "小学校" Then
+            If ste(0).sch_status_mno = "" Or ste(0).sch_status_mno = "幼稚園" Or ste(0).sch_status_mno = "小学校" Then
                 If Not child_edu_fst(0).Isfam_birthdayNull() Then
                     Dim chil_bir As String = child_edu_fst(0).fam_birthday
                     Dim child_birthday = Split(chil_bir, "/")
