@@ -41,17 +41,17 @@ Partial Public Class Form1
         Dim first_val As Double
         Dim all_val As Double
         Dim next_val As Double
+        Dim input_val As Double
+        Double.TryParse(Me.maininc_chi_edu_mid_school_val5.Text, input_val)
         ' Without a master row for the key, nothing is recalculated and the stored totals and
         ' labels keep their old values, although the edit itself has already been saved.
         If edu_mst_item.Rows.Count > 0 Then
-            ' Every branch except the "大学"/"高校" one converts the text box contents implicitly, so
-            ' the entry must be numeric; an empty box throws.
             If eme_chi_edu_tbl3_5_item(0).sch_status_mno = "中学校" Then
                 If eme_chi_edu_tbl3_5_item(0).sch_status_grade <> 1 Then
                     ' In mid-course, the entry is shared evenly over the years left and rounded
                     ' up. Example: school_age 3, grade 2 and an entry of 100000 give 50000 for
                     ' each of the two remaining years.
-                    first_val = Math.Ceiling(Me.maininc_chi_edu_mid_school_val5.Text / (edu_mst_item(0).school_age - eme_chi_edu_tbl3_5_item(0).sch_status_grade + 1))
+                    first_val = Math.Ceiling(input_val / (edu_mst_item(0).school_age - eme_chi_edu_tbl3_5_item(0).sch_status_grade + 1))
                     next_val = first_val
                 Else
                     ' From the first year, the entry is split in the master's first-year to
@@ -60,8 +60,8 @@ Partial Public Class Form1
                     ' for the first year and 200000 for each later year. Each share is rounded up,
                     ' so the parts can add up to slightly more than the entry.
                     all_val = (edu_mst_item(0).first_year_money + (edu_mst_item(0).next_year_money * (edu_mst_item(0).school_age - 1)))
-                    first_val = Math.Ceiling(Me.maininc_chi_edu_mid_school_val5.Text * edu_mst_item(0).first_year_money / all_val)
-                    next_val = Math.Ceiling(Me.maininc_chi_edu_mid_school_val5.Text * edu_mst_item(0).next_year_money / all_val)
+                    first_val = Math.Ceiling(input_val * edu_mst_item(0).first_year_money / all_val)
+                    next_val = Math.Ceiling(input_val * edu_mst_item(0).next_year_money / all_val)
                 End If
             Else
                 ' "大学" or "高校" means first_val and next_val are 0, so all six stored amounts end
@@ -71,8 +71,8 @@ Partial Public Class Form1
                     next_val = first_val
                 Else
                     all_val = (edu_mst_item(0).first_year_money + (edu_mst_item(0).next_year_money * (edu_mst_item(0).school_age - 1)))
-                    first_val = Math.Ceiling(Me.maininc_chi_edu_mid_school_val5.Text * edu_mst_item(0).first_year_money / all_val)
-                    next_val = Math.Ceiling(Me.maininc_chi_edu_mid_school_val5.Text * edu_mst_item(0).next_year_money / all_val)
+                    first_val = Math.Ceiling(input_val * edu_mst_item(0).first_year_money / all_val)
+                    next_val = Math.Ceiling(input_val * edu_mst_item(0).next_year_money / all_val)
                 End If
 
             End If
@@ -127,9 +127,9 @@ Partial Public Class Form1
             End If
 
             ' This block runs after the grade blocks and overwrites all six amounts whenever the
-            ' status is empty or "小学校", so for a child not yet in middle school the grade has no
-            ' effect on the result.
-            If eme_chi_edu_tbl3_5_item(0).sch_status_mno = "" Or eme_chi_edu_tbl3_5_item(0).sch_status_mno = "小学校" Then
+            ' status is empty, "幼稚園" or "小学校", so for a child not yet in middle school the grade
+            ' has no effect on the result.
+            If eme_chi_edu_tbl3_5_item(0).sch_status_mno = "" Or eme_chi_edu_tbl3_5_item(0).sch_status_mno = "幼稚園" Or eme_chi_edu_tbl3_5_item(0).sch_status_mno = "小学校" Then
                 Dim birth_month As Double
                 Dim sec_next_year_cnt2 As Integer
                 Dim price_reductions As Double
@@ -232,15 +232,17 @@ Partial Public Class Form1
         Dim first_val As Double
         Dim all_val As Double
         Dim next_val As Double
+        Dim input_val As Double
+        Double.TryParse(Me.maininc_chi_edu_mid_school_val6.Text, input_val)
         If edu_mst_item.Rows.Count > 0 Then
             If eme_chi_edu_tbl3_6_item(0).sch_status_mno = "中学校" Then
                 If eme_chi_edu_tbl3_6_item(0).sch_status_grade <> 1 Then
-                    first_val = Math.Ceiling(Me.maininc_chi_edu_mid_school_val6.Text / (edu_mst_item(0).school_age - eme_chi_edu_tbl3_6_item(0).sch_status_grade + 1))
+                    first_val = Math.Ceiling(input_val / (edu_mst_item(0).school_age - eme_chi_edu_tbl3_6_item(0).sch_status_grade + 1))
                     next_val = first_val
                 Else
                     all_val = (edu_mst_item(0).first_year_money + (edu_mst_item(0).next_year_money * (edu_mst_item(0).school_age - 1)))
-                    first_val = Math.Ceiling(Me.maininc_chi_edu_mid_school_val6.Text * edu_mst_item(0).first_year_money / all_val)
-                    next_val = Math.Ceiling(Me.maininc_chi_edu_mid_school_val6.Text * edu_mst_item(0).next_year_money / all_val)
+                    first_val = Math.Ceiling(input_val * edu_mst_item(0).first_year_money / all_val)
+                    next_val = Math.Ceiling(input_val * edu_mst_item(0).next_year_money / all_val)
                 End If
             Else
                 If eme_chi_edu_tbl3_6_item(0).sch_status_mno = "大学" Or eme_chi_edu_tbl3_6_item(0).sch_status_mno = "高校" Then
@@ -248,8 +250,8 @@ Partial Public Class Form1
                     next_val = first_val
                 Else
                     all_val = (edu_mst_item(0).first_year_money + (edu_mst_item(0).next_year_money * (edu_mst_item(0).school_age - 1)))
-                    first_val = Math.Ceiling(Me.maininc_chi_edu_mid_school_val6.Text * edu_mst_item(0).first_year_money / all_val)
-                    next_val = Math.Ceiling(Me.maininc_chi_edu_mid_school_val6.Text * edu_mst_item(0).next_year_money / all_val)
+                    first_val = Math.Ceiling(input_val * edu_mst_item(0).first_year_money / all_val)
+                    next_val = Math.Ceiling(input_val * edu_mst_item(0).next_year_money / all_val)
                 End If
 
             End If
@@ -296,8 +298,8 @@ Partial Public Class Form1
             End If
 
             ' As in the tab-5 handler, this overwrites the grade-based amounts when the status is
-            ' empty or "小学校".
-            If eme_chi_edu_tbl3_6_item(0).sch_status_mno = "" Or eme_chi_edu_tbl3_6_item(0).sch_status_mno = "小学校" Then
+            ' empty, "幼稚園" or "小学校".
+            If eme_chi_edu_tbl3_6_item(0).sch_status_mno = "" Or eme_chi_edu_tbl3_6_item(0).sch_status_mno = "幼稚園" Or eme_chi_edu_tbl3_6_item(0).sch_status_mno = "小学校" Then
                 Dim birth_month As Double
                 Dim sec_next_year_cnt2 As Integer
                 Dim price_reductions As Double
