@@ -147,7 +147,7 @@ Partial Public Class Form1
 
             ' This check comes after the grade blocks, so for a child not yet in middle school
             ' these values replace whatever those blocks set.
-            If eme_chi_edu_tbl3dt(0).sch_status_mno = "" Or eme_chi_edu_tbl3dt(0).sch_status_mno = "小学校" Then
+            If eme_chi_edu_tbl3dt(0).sch_status_mno = "" Or eme_chi_edu_tbl3dt(0).sch_status_mno = "幼稚園" Or eme_chi_edu_tbl3dt(0).sch_status_mno = "小学校" Then
 
                 ' Without a birthday, grade stays 0, so count becomes 13, or 14 after the
                 ' base-date step.
@@ -334,7 +334,7 @@ Partial Public Class Form1
 
             End If
 
-            If eme_chi_edu_tbl3dt(0).sch_status_mno = "" Or eme_chi_edu_tbl3dt(0).sch_status_mno = "小学校" Then
+            If eme_chi_edu_tbl3dt(0).sch_status_mno = "" Or eme_chi_edu_tbl3dt(0).sch_status_mno = "幼稚園" Or eme_chi_edu_tbl3dt(0).sch_status_mno = "小学校" Then
 
                 If Not fam_stru_tbldt(0).Isfam_birthdayNull Then
 
