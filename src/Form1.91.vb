@@ -126,7 +126,7 @@ Partial Public Class Form1
             ' This block runs after the grade blocks and overwrites all six values. It applies
             ' when the child is not yet in high school, so the increase starts only after the
             ' years left until high-school entry.
-            If edudata2.Item(0).sch_status_mno = "" Or edudata2.Item(0).sch_status_mno = "小学校" Or edudata2.Item(0).sch_status_mno = "中学校" Then
+            If edudata2.Item(0).sch_status_mno = "" Or edudata2.Item(0).sch_status_mno = "幼稚園" Or edudata2.Item(0).sch_status_mno = "小学校" Or edudata2.Item(0).sch_status_mno = "中学校" Then
                 ' With no birthday ch_year stays 0, so the offset becomes 16, or 17 when the base
                 ' date is on or before April 1.
                 If famstrudata3(0).Isfam_birthdayNull = False Then
@@ -285,7 +285,7 @@ Partial Public Class Form1
 
             ' Overwrites the grade-block results when the child is not yet in high school. The
             ' offset is 16 minus the school-year age.
-            If edudata2.Item(0).sch_status_mno = "" Or edudata2.Item(0).sch_status_mno = "小学校" Or edudata2.Item(0).sch_status_mno = "中学校" Then
+            If edudata2.Item(0).sch_status_mno = "" Or edudata2.Item(0).sch_status_mno = "幼稚園" Or edudata2.Item(0).sch_status_mno = "小学校" Or edudata2.Item(0).sch_status_mno = "中学校" Then
                 If famstrudata3(0).Isfam_birthdayNull = False Then
 
                     Dim chd_yobi = famstrudata3(0).fam_birthday
