@@ -36,6 +36,8 @@ Partial Public Class Form1
         Dim kind_result As Double
         Dim trace_first_year_money_kind As Double
         Dim trace_next_year_money_kind As Double
+        Dim input_val As Double
+        Double.TryParse(maininc_chi_edu_high_school_val4.Text, input_val)
 
         Dim education_mno As String
         ' The master row is keyed by the "高校" prefix plus the child's high-school code.
@@ -68,8 +70,7 @@ Partial Public Class Form1
                 If eme_chi_edu_tbl3_4s(0).sch_status_grade <> 1 Then
                     ' This splits the entry evenly over the remaining years, school_age - grade +
                     ' 1, and rounds up. Example: 1,000,001 over 2 years gives 500,001 per year.
-                    ' The text box must hold a number, or the implicit conversion throws.
-                    kind_result = Math.Ceiling((maininc_chi_edu_high_school_val4.Text / ((higher_education_mst_tables(0).school_age - eme_chi_edu_tbl3_4s(0).sch_status_grade) + 1)))
+                    kind_result = Math.Ceiling((input_val / ((higher_education_mst_tables(0).school_age - eme_chi_edu_tbl3_4s(0).sch_status_grade) + 1)))
                     year_val_next = kind_result
                 Else
                     trace_first_year_money_kind = higher_education_mst_tables(0).first_year_money + (higher_education_mst_tables(0).next_year_money * (higher_education_mst_tables(0).school_age - 1))
@@ -78,8 +79,8 @@ Partial Public Class Form1
                     ' 1,000,000. An entry of 2,000,000 then gives 800,000 for the first year and
                     ' 600,000 for each later year. Rounding up can make the parts total slightly
                     ' more than the entry.
-                    kind_result = Math.Ceiling((maininc_chi_edu_high_school_val4.Text * higher_education_mst_tables(0).first_year_money) / trace_first_year_money_kind)
-                    year_val_next = Math.Ceiling((maininc_chi_edu_high_school_val4.Text * higher_education_mst_tables(0).next_year_money) / trace_first_year_money_kind)
+                    kind_result = Math.Ceiling((input_val * higher_education_mst_tables(0).first_year_money) / trace_first_year_money_kind)
+                    year_val_next = Math.Ceiling((input_val * higher_education_mst_tables(0).next_year_money) / trace_first_year_money_kind)
                 End If
             ElseIf eme_chi_edu_tbl3_4s(0).sch_status_mno = "大学" Then
                 ' With a university status both amounts are 0, so whichever grade block runs
@@ -88,8 +89,8 @@ Partial Public Class Form1
                 year_val_next = kind_result
             Else
                 trace_first_year_money_kind = higher_education_mst_tables(0).first_year_money + (higher_education_mst_tables(0).next_year_money * (higher_education_mst_tables(0).school_age - 1))
-                kind_result = Math.Ceiling((maininc_chi_edu_high_school_val4.Text * higher_education_mst_tables(0).first_year_money) / trace_first_year_money_kind)
-                year_val_next = Math.Ceiling((maininc_chi_edu_high_school_val4.Text * higher_education_mst_tables(0).next_year_money) / trace_first_year_money_kind)
+                kind_result = Math.Ceiling((input_val * higher_education_mst_tables(0).first_year_money) / trace_first_year_money_kind)
+                year_val_next = Math.Ceiling((input_val * higher_education_mst_tables(0).next_year_money) / trace_first_year_money_kind)
             End If
 
             trace_yy = 0
@@ -137,10 +138,10 @@ Partial Public Class Form1
             End If
 
             ' This block runs after the grade checks, so it overwrites what they set whenever the
-            ' status is empty, elementary school or junior high school. The amounts then come from
-            ' the proportional split, and the exponent starts at the number of years until the
-            ' first high-school year.
-            If eme_chi_edu_tbl3_4s(0).sch_status_mno = "" Or eme_chi_edu_tbl3_4s(0).sch_status_mno = "小学校" Or eme_chi_edu_tbl3_4s(0).sch_status_mno = "中学校" Then
+            ' status is empty, kindergarten, elementary school or junior high school. The amounts
+            ' then come from the proportional split, and the exponent starts at the number of
+            ' years until the first high-school year.
+            If eme_chi_edu_tbl3_4s(0).sch_status_mno = "" Or eme_chi_edu_tbl3_4s(0).sch_status_mno = "幼稚園" Or eme_chi_edu_tbl3_4s(0).sch_status_mno = "小学校" Or eme_chi_edu_tbl3_4s(0).sch_status_mno = "中学校" Then
                 ' With no birthday stored, the interval stays 0. The exponent then comes out as
                 ' 16, or 17 if the base-date adjustment below applies.
                 If Not fam_stru_tbl(0).Isfam_birthdayNull Then
@@ -255,6 +256,8 @@ Partial Public Class Form1
         Dim kind_result As Double
         Dim trace_first_year_money_kind As Double
         Dim trace_next_year_money_kind As Double
+        Dim input_val As Double
+        Double.TryParse(maininc_chi_edu_high_school_val5.Text, input_val)
 
         Dim education_mno As String
         education_mno = "高校" + eme_chi_edu_tbl3_5s(0).high_school_mno
@@ -282,20 +285,20 @@ Partial Public Class Form1
         If higher_education_mst_tables.Rows.Count > 0 Then
             If eme_chi_edu_tbl3_5s(0).sch_status_mno = "高校" Then
                 If eme_chi_edu_tbl3_5s(0).sch_status_grade <> 1 Then
-                    kind_result = Math.Ceiling(maininc_chi_edu_high_school_val5.Text / ((higher_education_mst_tables(0).school_age - eme_chi_edu_tbl3_5s(0).sch_status_grade) + 1))
+                    kind_result = Math.Ceiling(input_val / ((higher_education_mst_tables(0).school_age - eme_chi_edu_tbl3_5s(0).sch_status_grade) + 1))
                     year_val_next = kind_result
                 Else
                     trace_first_year_money_kind = higher_education_mst_tables(0).first_year_money + (higher_education_mst_tables(0).next_year_money * (higher_education_mst_tables(0).school_age - 1))
-                    kind_result = Math.Ceiling((maininc_chi_edu_high_school_val5.Text * higher_education_mst_tables(0).first_year_money) / trace_first_year_money_kind)
-                    year_val_next = Math.Ceiling((maininc_chi_edu_high_school_val5.Text * higher_education_mst_tables(0).next_year_money) / trace_first_year_money_kind)
+                    kind_result = Math.Ceiling((input_val * higher_education_mst_tables(0).first_year_money) / trace_first_year_money_kind)
+                    year_val_next = Math.Ceiling((input_val * higher_education_mst_tables(0).next_year_money) / trace_first_year_money_kind)
                 End If
             ElseIf eme_chi_edu_tbl3_5s(0).sch_status_mno = "大学" Then
                 kind_result = 0
                 year_val_next = kind_result
             Else
                 trace_first_year_money_kind = higher_education_mst_tables(0).first_year_money + (higher_education_mst_tables(0).next_year_money * (higher_education_mst_tables(0).school_age - 1))
-                kind_result = Math.Ceiling((maininc_chi_edu_high_school_val5.Text * higher_education_mst_tables(0).first_year_money) / trace_first_year_money_kind)
-                year_val_next = Math.Ceiling((maininc_chi_edu_high_school_val5.Text * higher_education_mst_tables(0).next_year_money) / trace_first_year_money_kind)
+                kind_result = Math.Ceiling((input_val * higher_education_mst_tables(0).first_year_money) / trace_first_year_money_kind)
+                year_val_next = Math.Ceiling((input_val * higher_education_mst_tables(0).next_year_money) / trace_first_year_money_kind)
             End If
 
             trace_yy = 0
@@ -339,7 +342,7 @@ Partial Public Class Form1
 
             ' As in the val4 handler, this overwrites the grade results for a child not yet in
             ' high school.
-            If eme_chi_edu_tbl3_5s(0).sch_status_mno = "" Or eme_chi_edu_tbl3_5s(0).sch_status_mno = "小学校" Or eme_chi_edu_tbl3_5s(0).sch_status_mno = "中学校" Then
+            If eme_chi_edu_tbl3_5s(0).sch_status_mno = "" Or eme_chi_edu_tbl3_5s(0).sch_status_mno = "幼稚園" Or eme_chi_edu_tbl3_5s(0).sch_status_mno = "小学校" Or eme_chi_edu_tbl3_5s(0).sch_status_mno = "中学校" Then
                 If Not fam_stru_tbls(0).Isfam_birthdayNull Then
                     Dim fam_birthdays As String
                     Dim base_date_infams As String()
