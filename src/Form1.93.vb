@@ -134,7 +134,7 @@ Partial Public Class Form1
 
             ' This block comes after the grade branches and overwrites all six values. For a child
             ' not yet in high school, only this timing counts, whatever grade is stored.
-            If (eme_chi_edu_t6(0).sch_status_mno = "" Or eme_chi_edu_t6(0).sch_status_mno = "小学校" Or eme_chi_edu_t6(0).sch_status_mno = "中学校") Then
+            If (eme_chi_edu_t6(0).sch_status_mno = "" Or eme_chi_edu_t6(0).sch_status_mno = "幼稚園" Or eme_chi_edu_t6(0).sch_status_mno = "小学校" Or eme_chi_edu_t6(0).sch_status_mno = "中学校") Then
 
                 Dim fam_pat_bdt As String
                 Dim fambirth_date As String()
@@ -334,7 +334,7 @@ Partial Public Class Form1
 
             ' This block must stay after the grade branches, because it replaces their results for
             ' a child not yet in high school.
-            If (eme_chi_edu_t7(0).sch_status_mno = "" Or eme_chi_edu_t7(0).sch_status_mno = "小学校" Or eme_chi_edu_t7(0).sch_status_mno = "中学校") Then
+            If (eme_chi_edu_t7(0).sch_status_mno = "" Or eme_chi_edu_t7(0).sch_status_mno = "幼稚園" Or eme_chi_edu_t7(0).sch_status_mno = "小学校" Or eme_chi_edu_t7(0).sch_status_mno = "中学校") Then
 
                 Dim fam_pat_bdt As String
                 Dim fambirth_date As String()
