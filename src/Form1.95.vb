@@ -261,7 +261,7 @@ Partial Public Class Form1
             ' This block runs after the grade blocks and rewrites every year they could have set,
             ' under the same school_age limits, so for a child below university the grade number
             ' has no effect on the result.
-            If fam_pat_data.Item(0).sch_status_mno = "" Or fam_pat_data.Item(0).sch_status_mno = "小学校" Or fam_pat_data.Item(0).sch_status_mno = "中学校" Or fam_pat_data.Item(0).sch_status_mno = "高校" Then
+            If fam_pat_data.Item(0).sch_status_mno = "" Or fam_pat_data.Item(0).sch_status_mno = "幼稚園" Or fam_pat_data.Item(0).sch_status_mno = "小学校" Or fam_pat_data.Item(0).sch_status_mno = "中学校" Or fam_pat_data.Item(0).sch_status_mno = "高校" Then
                 Dim ag As Double
                 If fam_snto1.Item(0).Isfam_birthdayNull = False Then
                     Dim f_birth As String()
