@@ -35,6 +35,8 @@ Partial Public Class Form1
         Dim high_up As Double
         Dim high_val As Double
         Dim high As Double
+        Dim input_val As Double
+        Double.TryParse(maininc_chi_edu_high_school_val8.Text, input_val)
         Dim edu_mst_key As String = "高校" & eme_chi_edu_data(0).high_school_mno
         Dim edu_mst_data As moneyDataSet.edu_mstDataTable
         edu_mst_data = Edu_mstTableAdapter.GetData(edu_mst_key)
@@ -44,7 +46,7 @@ Partial Public Class Form1
                 If Not eme_chi_edu_data(0).sch_status_grade = 1 Then
                     ' Mid-course, the remaining cost is split evenly over the years left and
                     ' rounded up. For example, with school_age 3 and grade 2 it is divided by 2.
-                    high_val = Math.Ceiling(CDbl(maininc_chi_edu_high_school_val8.Text) / (edu_mst_data(0).school_age - eme_chi_edu_data(0).sch_status_grade + 1))
+                    high_val = Math.Ceiling(input_val / (edu_mst_data(0).school_age - eme_chi_edu_data(0).sch_status_grade + 1))
                     high_up = high_val
                 Else
                     ' Splits the cost in the ratio of first-year to later-year fees. For example,
@@ -52,8 +54,8 @@ Partial Public Class Form1
                     ' yields 500 and 400. Rounding each share up can make the shares total more
                     ' than the input.
                     high = edu_mst_data(0).first_year_money + edu_mst_data(0).next_year_money * (edu_mst_data(0).school_age - 1)
-                    high_val = Math.Ceiling(CDbl(maininc_chi_edu_high_school_val8.Text) * edu_mst_data(0).first_year_money / high)
-                    high_up = Math.Ceiling(CDbl(maininc_chi_edu_high_school_val8.Text) * edu_mst_data(0).next_year_money / high)
+                    high_val = Math.Ceiling(input_val * edu_mst_data(0).first_year_money / high)
+                    high_up = Math.Ceiling(input_val * edu_mst_data(0).next_year_money / high)
                 End If
             ElseIf eme_chi_edu_data(0).sch_status_mno = "大学" Then
                 ' A university student has no high-school cost left.
@@ -61,8 +63,8 @@ Partial Public Class Form1
                 high_up = high_val
             Else
                 high = edu_mst_data(0).first_year_money + edu_mst_data(0).next_year_money * (edu_mst_data(0).school_age - 1)
-                high_val = Math.Ceiling(CDbl(maininc_chi_edu_high_school_val8.Text) * edu_mst_data(0).first_year_money / high)
-                high_up = Math.Ceiling(CDbl(maininc_chi_edu_high_school_val8.Text) * edu_mst_data(0).next_year_money / high)
+                high_val = Math.Ceiling(input_val * edu_mst_data(0).first_year_money / high)
+                high_up = Math.Ceiling(input_val * edu_mst_data(0).next_year_money / high)
             End If
             Dim t As Double = 0
             Dim high_val10 As Double
@@ -107,7 +109,7 @@ Partial Public Class Form1
                 high_val10 = (1 + edu_up / 100) ^ t * high_up
             End If
             ' Before high school, growth starts at the number of years until age 16.
-            If eme_chi_edu_data(0).sch_status_mno = "" Or eme_chi_edu_data(0).sch_status_mno = "小学校" Or eme_chi_edu_data(0).sch_status_mno = "中学校" Then
+            If eme_chi_edu_data(0).sch_status_mno = "" Or eme_chi_edu_data(0).sch_status_mno = "幼稚園" Or eme_chi_edu_data(0).sch_status_mno = "小学校" Or eme_chi_edu_data(0).sch_status_mno = "中学校" Then
 
                 Dim age_year As Double = 0
                 If Not fam_str_data(0).Isfam_birthdayNull Then
