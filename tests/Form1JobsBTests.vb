@@ -67,6 +67,12 @@ Public Class Form1JobsBTests
         Application.DoEvents()
     End Sub
 
+    '入力欄を離れた時の検証（Validating、Validated）を起こす
+    Private Shared Sub RaiseValidated(ByVal c As Control)
+        GetType(Control).GetMethod("OnValidating", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {New System.ComponentModel.CancelEventArgs})
+        GetType(Control).GetMethod("OnValidated", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {EventArgs.Empty})
+    End Sub
+
     'コンボで選んで、次の入力欄へ移る
     Private Shared Sub Choose(ByVal combo As ComboBox, ByVal text As String, ByVal [next] As Control)
         combo.Focus()
@@ -387,6 +393,22 @@ Public Class Form1JobsBTests
         Assert.Equal(215385, CInt(Scalar("SELECT ele1_val" & where)))
         Assert.Equal(CInt(215385 * 1.02 ^ 3), CInt(Scalar("SELECT ele1_upval" & where)))
         Assert.Equal(196924, CInt(Scalar("SELECT ele2_val" & where)))
+    End Sub
+
+    <Fact>
+    Public Sub J26_scenario_education_cost_cleared_counts_as_zero()
+        AddChild(2, "山田 一郎", "子供１", "2015/06/10", 8)
+        Dim f = OpenForm1()
+        EnterAge(f, 1, "8")
+        SelectTab(f, f.maininc_child_lifeeve_tab)
+        Type(f.maininc_chi_edu_ele_school_val1, "1200000", f.maininc_chi_edu_mid_school_val1)
+        '教育費を消して離れる（Validated）と、0 として計算し直す
+        f.maininc_chi_edu_ele_school_val1.Text = ""
+        RaiseValidated(f.maininc_chi_edu_ele_school_val1)
+        Dim where As String = " FROM eme_chi_edu_tbl WHERE family_no = 1 AND fami_pat_no = 1 AND emergency_pat_no = 3 AND child_edu_no = 1"
+        Assert.Equal(0, CInt(Scalar("SELECT ele2_val" & where)))
+        Assert.Equal(0, CInt(Scalar("SELECT upall_val" & where)))
+        Assert.Equal("0", f.maininc_chi_edu_all_upval_label1.Text)
     End Sub
 
     <Fact>
