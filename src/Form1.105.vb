@@ -16,6 +16,8 @@ Partial Public Class Form1
         ' not reach the database.
         Eme_chi_edu_tbl4_3BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
+        Dim ele_total As Double
+        Double.TryParse(subinc_chi_edu_ele_school_val3.Text, ele_total)
         ' tbl409, famtbl01, zoutbl08 and zoutbl02 are all read at index 0. Each needs at least one
         ' row, or the handler throws.
         Dim tbl409 As moneyDataSet.eme_chi_edu_tbl4_3DataTable = Eme_chi_edu_tbl4_3TableAdapter.GetData(plan_sel_family_no.Text, sel_fami_pat_no.Text)
@@ -43,7 +45,7 @@ Partial Public Class Form1
                     ' Spreads the total evenly over the grades still to attend, counting the
                     ' current one. Example: school_age 6, grade 3 gives 4 years; 400000 becomes
                     ' 100000 a year.
-                    hosp_month = Math.Ceiling(subinc_chi_edu_ele_school_val3.Text / (eduTbl4(0).school_age - tbl409(0).sch_status_grade + 1))
+                    hosp_month = Math.Ceiling(ele_total / (eduTbl4(0).school_age - tbl409(0).sch_status_grade + 1))
                     hosp_month2 = hosp_month
 
                 Else
@@ -54,8 +56,8 @@ Partial Public Class Form1
                     ' Example: first 150, next 100, school_age 6 gives sum_val 650; 650000 entered
                     ' gives 150000 then 100000 per year. Ceiling rounds each share up, so the six
                     ' years can sum slightly above the input.
-                    hosp_month = Math.Ceiling((subinc_chi_edu_ele_school_val3.Text * eduTbl4(0).first_year_money) / sum_val)
-                    hosp_month2 = Math.Ceiling((subinc_chi_edu_ele_school_val3.Text * eduTbl4(0).next_year_money) / sum_val)
+                    hosp_month = Math.Ceiling((ele_total * eduTbl4(0).first_year_money) / sum_val)
+                    hosp_month2 = Math.Ceiling((ele_total * eduTbl4(0).next_year_money) / sum_val)
 
                 End If
 
@@ -69,8 +71,8 @@ Partial Public Class Form1
                 '小，中学校以外進学（在籍）時
 
                 sum_val = eduTbl4(0).first_year_money + (eduTbl4(0).next_year_money * (eduTbl4(0).school_age - 1))
-                hosp_month = Math.Ceiling((subinc_chi_edu_ele_school_val3.Text * eduTbl4(0).first_year_money) / sum_val)
-                hosp_month2 = Math.Ceiling((subinc_chi_edu_ele_school_val3.Text * eduTbl4(0).next_year_money) / sum_val)
+                hosp_month = Math.Ceiling((ele_total * eduTbl4(0).first_year_money) / sum_val)
+                hosp_month2 = Math.Ceiling((ele_total * eduTbl4(0).next_year_money) / sum_val)
 
             End If
 
