@@ -16,6 +16,8 @@ Partial Public Class Form1
         ' old cost.
         Me.Eme_chi_edu_tbl4_7BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
+        Dim ele_total As Double
+        Double.TryParse(subinc_chi_edu_ele_school_val7.Text, ele_total)
         'ファイル費項目19番
         Dim eme_chi_edu_dt As moneyDataSet.eme_chi_edu_tbl4_7DataTable = Eme_chi_edu_tbl4_7TableAdapter.GetData(plan_sel_family_no.Text, sel_fami_pat_no.Text)
         Dim fam_pat_tbl_dt As moneyDataSet.fam_pat_tblDataTable = Fam_pat_tblTableAdapter.GetDataBy1(plan_sel_family_no.Text, sel_fami_pat_no.Text)
@@ -40,9 +42,8 @@ Partial Public Class Form1
                 If eme_chi_edu_dt.Item(0).sch_status_grade <> 1 Then
                     ' In a later grade the cost is split evenly over the years left, rounded up.
                     ' For example, 600000 with school_age 6 at grade 3 covers 4 years, giving
-                    ' 150000 per year. The text is converted to a number implicitly, so
-                    ' non-numeric input throws here.
-                    mod_ele_val = Math.Ceiling(subinc_chi_edu_ele_school_val7.Text / (edu_ele_tbl_dt.Item(0).school_age - eme_chi_edu_dt.Item(0).sch_status_grade + 1))
+                    ' 150000 per year.
+                    mod_ele_val = Math.Ceiling(ele_total / (edu_ele_tbl_dt.Item(0).school_age - eme_chi_edu_dt.Item(0).sch_status_grade + 1))
                     mod_mid_val = mod_ele_val
                 Else
                     ' In grade 1, or with an unrecognised status, the first year is weighted by
@@ -50,8 +51,8 @@ Partial Public Class Form1
                     ' 620000. An input of 620000 then gives 120000 for the first year and 100000
                     ' for each later year.
                     honts_total_year = edu_ele_tbl_dt.Item(0).first_year_money + edu_ele_tbl_dt.Item(0).next_year_money * (edu_ele_tbl_dt.Item(0).school_age - 1)
-                    mod_ele_val = Math.Ceiling(subinc_chi_edu_ele_school_val7.Text * edu_ele_tbl_dt.Item(0).first_year_money / honts_total_year)
-                    mod_mid_val = Math.Ceiling(subinc_chi_edu_ele_school_val7.Text * edu_ele_tbl_dt.Item(0).next_year_money / honts_total_year)
+                    mod_ele_val = Math.Ceiling(ele_total * edu_ele_tbl_dt.Item(0).first_year_money / honts_total_year)
+                    mod_mid_val = Math.Ceiling(ele_total * edu_ele_tbl_dt.Item(0).next_year_money / honts_total_year)
                 End If
             ElseIf eme_chi_edu_dt.Item(0).sch_status_mno = "大学" Or eme_chi_edu_dt.Item(0).sch_status_mno = "高校" Or eme_chi_edu_dt.Item(0).sch_status_mno = "中学校" Then
                 ' The child has already moved past elementary school, so every slot is written as
@@ -60,8 +61,8 @@ Partial Public Class Form1
                 mod_mid_val = mod_ele_val
             Else
                 honts_total_year = edu_ele_tbl_dt.Item(0).first_year_money + edu_ele_tbl_dt.Item(0).next_year_money * (edu_ele_tbl_dt.Item(0).school_age - 1)
-                mod_ele_val = Math.Ceiling(subinc_chi_edu_ele_school_val7.Text * edu_ele_tbl_dt.Item(0).first_year_money / honts_total_year)
-                mod_mid_val = Math.Ceiling(subinc_chi_edu_ele_school_val7.Text * edu_ele_tbl_dt.Item(0).next_year_money / honts_total_year)
+                mod_ele_val = Math.Ceiling(ele_total * edu_ele_tbl_dt.Item(0).first_year_money / honts_total_year)
+                mod_mid_val = Math.Ceiling(ele_total * edu_ele_tbl_dt.Item(0).next_year_money / honts_total_year)
             End If
             ' The exponent is the number of years from now. Each later slot raises it by one. For
             ' example, 100000 at 2% with exponent 2 gives 104040.
