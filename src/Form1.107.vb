@@ -224,11 +224,11 @@ Partial Public Class Form1
                 in_value_6 = e_school_value_2nd_grade
                 up_value_6 = (1 + CDec(education_up_per) / 100) ^ part_cnt * e_school_value_2nd_grade
             End If
-            ' An empty status means the child has not started school yet. Age is the base-date
-            ' year minus the birth year, adjusted for the April school-year start, and the
-            ' increase exponent for grade 1 then starts at 7 - age. If the birthday is null, age
-            ' stays 0 and the exponent starts at 7.
-            If rows1(0).sch_status_mno = "" Then
+            ' An empty or kindergarten status means the child has not started school yet. Age is
+            ' the base-date year minus the birth year, adjusted for the April school-year start,
+            ' and the increase exponent for grade 1 then starts at 7 - age. If the birthday is
+            ' null, age stays 0 and the exponent starts at 7.
+            If rows1(0).sch_status_mno = "" Or rows1(0).sch_status_mno = "幼稚園" Then
                 If Not fam_stru_tblrows(0).Isfam_birthdayNull Then
                     Dim children_info() As String
                     children_info = Split(fam_stru_tblrows(0).fam_birthday, "/")
