@@ -119,7 +119,7 @@ Partial Public Class Form1
             ' This block runs after the grade blocks and overwrites all three years. For a child
             ' not yet in high school, the start is pushed out by lave_age years whatever
             ' sch_status_grade holds.
-            If eme_chi_edu_tbl4_6DataTable.Item(0).sch_status_mno = "" Or eme_chi_edu_tbl4_6DataTable.Item(0).sch_status_mno = "小学校" Or eme_chi_edu_tbl4_6DataTable.Item(0).sch_status_mno = "中学校" Then
+            If eme_chi_edu_tbl4_6DataTable.Item(0).sch_status_mno = "" Or eme_chi_edu_tbl4_6DataTable.Item(0).sch_status_mno = "幼稚園" Or eme_chi_edu_tbl4_6DataTable.Item(0).sch_status_mno = "小学校" Or eme_chi_edu_tbl4_6DataTable.Item(0).sch_status_mno = "中学校" Then
                 Dim fam_age As Double
                 If fam_stru_tblDataTable.Item(0).Isfam_birthdayNull = False Then
                     Dim fam_birthday_strings As String()
@@ -289,7 +289,7 @@ Partial Public Class Form1
             End If
             ' This block must stay after the grade blocks so its delayed start overwrites their
             ' values.
-            If eme_chi_edu_tbl4_7DataTable.Item(0).sch_status_mno = "" Or eme_chi_edu_tbl4_7DataTable.Item(0).sch_status_mno = "小学校" Or eme_chi_edu_tbl4_7DataTable.Item(0).sch_status_mno = "中学校" Then
+            If eme_chi_edu_tbl4_7DataTable.Item(0).sch_status_mno = "" Or eme_chi_edu_tbl4_7DataTable.Item(0).sch_status_mno = "幼稚園" Or eme_chi_edu_tbl4_7DataTable.Item(0).sch_status_mno = "小学校" Or eme_chi_edu_tbl4_7DataTable.Item(0).sch_status_mno = "中学校" Then
                 Dim fam_age As Double
                 If fam_stru_tblDataTable.Item(0).Isfam_birthdayNull = False Then
                     Dim fam_birthday_strings As String()
