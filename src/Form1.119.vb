@@ -284,7 +284,7 @@ Partial Public Class Form1
 
             ' For a child not yet at university, the growth years start at the gap between the
             ' child's school-year age and university entry.
-            If eme_chi_edu_4_4_ns.Item(0).sch_status_mno = "" Or eme_chi_edu_4_4_ns.Item(0).sch_status_mno = "小学校" Or eme_chi_edu_4_4_ns.Item(0).sch_status_mno = "中学校" Or eme_chi_edu_4_4_ns.Item(0).sch_status_mno = "高校" Then
+            If eme_chi_edu_4_4_ns.Item(0).sch_status_mno = "" Or eme_chi_edu_4_4_ns.Item(0).sch_status_mno = "幼稚園" Or eme_chi_edu_4_4_ns.Item(0).sch_status_mno = "小学校" Or eme_chi_edu_4_4_ns.Item(0).sch_status_mno = "中学校" Or eme_chi_edu_4_4_ns.Item(0).sch_status_mno = "高校" Then
                 Dim ay_xq As String
                 ' If there is no birthday, ayj_base1 stays 0 (or -1 after the adjustment below),
                 ' so growth starts at 19 or 20 years.
