@@ -12,6 +12,8 @@ Partial Public Class Form1
         ' database, not the bound row.
         Me.Eme_chi_edu_tbl4_4BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
+        Dim ele_total As Double
+        Double.TryParse(subinc_chi_edu_ele_school_val4.Text, ele_total)
         Dim get_ec_row As MoneyDataSet.eme_chi_edu_tbl4_4DataTable
         get_ec_row = Me.Eme_chi_edu_tbl4_4TableAdapter.GetData(CInt(plan_sel_family_no.Text), CInt(sel_fami_pat_no.Text))
         Dim get_base_date As MoneyDataSet.fam_pat_tblDataTable
@@ -41,15 +43,15 @@ Partial Public Class Form1
                     ' Mid-course, the entered cost is spread evenly over the years left, including
                     ' the current one. Example: 600000, school_age 6, grade 4 gives 200000 a year.
                     ' Ceiling can make the sum slightly more than the entry.
-                    get_edu_cal_ele_a0 = Math.Ceiling(subinc_chi_edu_ele_school_val4.Text / (get_edu_ele(0).school_age - get_ec_row(0).sch_status_grade + 1))
+                    get_edu_cal_ele_a0 = Math.Ceiling(ele_total / (get_edu_ele(0).school_age - get_ec_row(0).sch_status_grade + 1))
                     get_edu_cal_ele_a1 = get_edu_cal_ele_a0
                 Else
                     ' Weighted split: first year gets first_year_money shares and each later year
                     ' next_year_money shares. Example: 200 and 100 with school_age 6 give kj =
                     ' 700, so 700000 becomes 200000 in year 1 and 100000 in each later year.
                     Dim kj As Double = CDec(get_edu_ele(0).first_year_money + get_edu_ele(0).next_year_money * (get_edu_ele(0).school_age - 1))
-                    get_edu_cal_ele_a0 = Math.Ceiling(subinc_chi_edu_ele_school_val4.Text * get_edu_ele(0).first_year_money / kj)
-                    get_edu_cal_ele_a1 = Math.Ceiling(subinc_chi_edu_ele_school_val4.Text * get_edu_ele(0).next_year_money / kj)
+                    get_edu_cal_ele_a0 = Math.Ceiling(ele_total * get_edu_ele(0).first_year_money / kj)
+                    get_edu_cal_ele_a1 = Math.Ceiling(ele_total * get_edu_ele(0).next_year_money / kj)
                 End If
             ElseIf get_ec_row(0).sch_status_mno = "大学" Or get_ec_row(0).sch_status_mno = "高校" Or get_ec_row(0).sch_status_mno = "中学校" Then
                 ' Past elementary school, every elementary year is 0. The grade blocks below then
@@ -59,8 +61,8 @@ Partial Public Class Form1
                 ' Any other status, including empty, uses the same weighted split as a first-year
                 ' start.
                 Dim kj As Double = CDec(get_edu_ele(0).first_year_money + get_edu_ele(0).next_year_money * (get_edu_ele(0).school_age - 1))
-                get_edu_cal_ele_a0 = Math.Ceiling(subinc_chi_edu_ele_school_val4.Text * get_edu_ele(0).first_year_money / kj)
-                get_edu_cal_ele_a1 = Math.Ceiling(subinc_chi_edu_ele_school_val4.Text * get_edu_ele(0).next_year_money / kj)
+                get_edu_cal_ele_a0 = Math.Ceiling(ele_total * get_edu_ele(0).first_year_money / kj)
+                get_edu_cal_ele_a1 = Math.Ceiling(ele_total * get_edu_ele(0).next_year_money / kj)
             End If
 
 
@@ -110,7 +112,7 @@ Partial Public Class Form1
             End If '１年任意の算定
 
             '１年切りの算定
-            If get_ec_row(0).sch_status_mno = "" Then
+            If get_ec_row(0).sch_status_mno = "" Or get_ec_row(0).sch_status_mno = "幼稚園" Then
                 Dim nenrei As Double
 
                 If Not get_ec_fs(0).Isfam_birthdayNull Then
