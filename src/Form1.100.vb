@@ -16,6 +16,8 @@ Partial Public Class Form1
         ' the reads below see the entry.
         Me.Eme_chi_edu_tbl3_8BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
+        Dim college_total As Double
+        Double.TryParse(maininc_chi_edu_college_school_val8.Text, college_total)
         ' The (0) lookups below expect at least one row for this family and pattern; an empty
         ' result throws.
         Dim eme_chi_edu_tbl3_8data = Eme_chi_edu_tbl3_8TableAdapter.GetData(CInt(Me.plan_sel_family_no.Text), CInt(Me.sel_fami_pat_no.Text))
@@ -71,9 +73,8 @@ Partial Public Class Form1
                             ' The grade 2 and later years left, counting the current one,
                             ' share the total equally. Example: school_age 4, grade 2 and
                             ' 3,000,000 give 3 years of 1,000,000. If the grade exceeds
-                            ' school_age, both amounts stay 0. The text is converted
-                            ' late-bound, so non-numeric input throws InvalidCastException.
-                            season = Math.Ceiling(Me.maininc_chi_edu_college_school_val8.Text / ((edu_mstdata(0).school_age - eme_chi_edu_tbl3_8data(0).sch_status_grade) + 1))   '2020/02/05add 1増
+                            ' school_age, both amounts stay 0.
+                            season = Math.Ceiling(college_total / ((edu_mstdata(0).school_age - eme_chi_edu_tbl3_8data(0).sch_status_grade) + 1))   '2020/02/05add 1増
                             season2 = season
                         End If
                     Else '2020/02/26add
@@ -85,23 +86,23 @@ Partial Public Class Form1
                             ' yields 1,200,000 and 900,000. Ceiling rounds each year up, so
                             ' the slots can sum slightly above the entry.
                             limit_nano = edu_mstdata(0).first_year_money + edu_mstdata(0).send_money + (edu_mstdata(0).next_year_money + edu_mstdata(0).send_money) * (edu_mstdata(0).school_age - 1)
-                            season = Math.Ceiling(Me.maininc_chi_edu_college_school_val8.Text * (edu_mstdata(0).first_year_money + edu_mstdata(0).send_money) / limit_nano)
-                            season2 = Math.Ceiling(Me.maininc_chi_edu_college_school_val8.Text * (edu_mstdata(0).next_year_money + edu_mstdata(0).send_money) / limit_nano)
+                            season = Math.Ceiling(college_total * (edu_mstdata(0).first_year_money + edu_mstdata(0).send_money) / limit_nano)
+                            season2 = Math.Ceiling(college_total * (edu_mstdata(0).next_year_money + edu_mstdata(0).send_money) / limit_nano)
                         Else
                             limit_nano = edu_mstdata(0).first_year_money + (edu_mstdata(0).next_year_money * (edu_mstdata(0).school_age - 1))
-                            season = Math.Ceiling(Me.maininc_chi_edu_college_school_val8.Text * edu_mstdata(0).first_year_money / limit_nano)
-                            season2 = Math.Ceiling(Me.maininc_chi_edu_college_school_val8.Text * edu_mstdata(0).next_year_money / limit_nano)
+                            season = Math.Ceiling(college_total * edu_mstdata(0).first_year_money / limit_nano)
+                            season2 = Math.Ceiling(college_total * edu_mstdata(0).next_year_money / limit_nano)
                         End If
                     End If
                 Else
                     If eme_chi_edu_tbl3_8data(0).area_mno = "仕送り" Then
                         limit_nano = edu_mstdata(0).first_year_money + edu_mstdata(0).send_money + (edu_mstdata(0).next_year_money + edu_mstdata(0).send_money) * (edu_mstdata(0).school_age - 1)
-                        season = Math.Ceiling(Me.maininc_chi_edu_college_school_val8.Text * (edu_mstdata(0).first_year_money + edu_mstdata(0).send_money) / limit_nano)
-                        season2 = Math.Ceiling(Me.maininc_chi_edu_college_school_val8.Text * (edu_mstdata(0).next_year_money + edu_mstdata(0).send_money) / limit_nano)
+                        season = Math.Ceiling(college_total * (edu_mstdata(0).first_year_money + edu_mstdata(0).send_money) / limit_nano)
+                        season2 = Math.Ceiling(college_total * (edu_mstdata(0).next_year_money + edu_mstdata(0).send_money) / limit_nano)
                     Else
                         limit_nano = edu_mstdata(0).first_year_money + (edu_mstdata(0).next_year_money * (edu_mstdata(0).school_age - 1))
-                        season = Math.Ceiling(Me.maininc_chi_edu_college_school_val8.Text * edu_mstdata(0).first_year_money / limit_nano)
-                        season2 = Math.Ceiling(Me.maininc_chi_edu_college_school_val8.Text * edu_mstdata(0).next_year_money / limit_nano)
+                        season = Math.Ceiling(college_total * edu_mstdata(0).first_year_money / limit_nano)
+                        season2 = Math.Ceiling(college_total * edu_mstdata(0).next_year_money / limit_nano)
                     End If
                 End If
             End If
@@ -254,9 +255,9 @@ Partial Public Class Form1
                 End If
             End If
             ' This branch runs after the grade branches and overwrites every slot they set. A
-            ' child with no school status or still in elementary, middle or high school
-            ' therefore always gets the pre-university schedule, so keep it last.
-            If eme_chi_edu_tbl3_8data(0).sch_status_mno = "" Or eme_chi_edu_tbl3_8data(0).sch_status_mno = "小学校" Or eme_chi_edu_tbl3_8data(0).sch_status_mno = "中学校" Or eme_chi_edu_tbl3_8data(0).sch_status_mno = "高校" Then '2020/04/27mod
+            ' child with no school status or still in kindergarten, elementary, middle or high
+            ' school therefore always gets the pre-university schedule, so keep it last.
+            If eme_chi_edu_tbl3_8data(0).sch_status_mno = "" Or eme_chi_edu_tbl3_8data(0).sch_status_mno = "幼稚園" Or eme_chi_edu_tbl3_8data(0).sch_status_mno = "小学校" Or eme_chi_edu_tbl3_8data(0).sch_status_mno = "中学校" Or eme_chi_edu_tbl3_8data(0).sch_status_mno = "高校" Then '2020/04/27mod
                 Dim month_no As Double
                 If Not fam_stru_tbl2data(0).Isfam_birthdayNull Then
                     Dim baby_birth_day As String '赤ちゃんの生年月日
