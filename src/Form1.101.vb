@@ -210,6 +210,8 @@ Partial Public Class Form1
         ' before UpdateAll writes it.
         Me.Eme_chi_edu_tbl4_1BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
+        Dim ele_total As Double
+        Double.TryParse(subinc_chi_edu_ele_school_val1.Text, ele_total)
         Dim cap_data = Me.Eme_chi_edu_tbl4_1TableAdapter.GetData(plan_sel_family_no.Text, sel_fami_pat_no.Text)
         Dim patdtb = Me.Fam_pat_tblTableAdapter.GetDataBy1(plan_sel_family_no.Text, sel_fami_pat_no.Text)
         ' Only the first row of each lookup is used. An empty result fails at this index.
@@ -231,7 +233,7 @@ Partial Public Class Form1
                     ' Mid-course, only the years left count, split evenly. Example: school_age 6,
                     ' grade 4 leaves 3 years, so 300000 becomes 100000 a year, rounded up.
                     Dim first_ele_val = eskidtb(0).school_age - cap_data(0).sch_status_grade + 1
-                    first_val = Math.Ceiling(CDbl(subinc_chi_edu_ele_school_val1.Text) / first_ele_val)
+                    first_val = Math.Ceiling(ele_total / first_ele_val)
                     next_val = first_val
                 Else
                     ' Weighted split: the first year gets weight first_year_money and every later
@@ -239,8 +241,8 @@ Partial Public Class Form1
                     ' 350, so a total of 700000 becomes 200000 for year one and 100000 for each
                     ' later year. Ceiling can push the sum slightly above the entered total.
                     Dim ratio_val As Double = eskidtb(0).first_year_money + eskidtb(0).next_year_money * (eskidtb(0).school_age - 1)
-                    first_val = Math.Ceiling(CDbl(subinc_chi_edu_ele_school_val1.Text) * eskidtb(0).first_year_money / ratio_val)
-                    next_val = Math.Ceiling(CDbl(subinc_chi_edu_ele_school_val1.Text) * eskidtb(0).next_year_money / ratio_val)
+                    first_val = Math.Ceiling(ele_total * eskidtb(0).first_year_money / ratio_val)
+                    next_val = Math.Ceiling(ele_total * eskidtb(0).next_year_money / ratio_val)
                 End If
             Else
                 ' The child is past elementary school, so every elementary year is zero.
@@ -251,8 +253,8 @@ Partial Public Class Form1
                     ' Any status other than elementary or a later school, including empty, uses
                     ' the full six-year weighted split.
                     Dim ratio_val As Double = eskidtb(0).first_year_money + eskidtb(0).next_year_money * (eskidtb(0).school_age - 1)
-                    first_val = Math.Ceiling(CDbl(subinc_chi_edu_ele_school_val1.Text) * eskidtb(0).first_year_money / ratio_val)
-                    next_val = Math.Ceiling(CDbl(subinc_chi_edu_ele_school_val1.Text) * eskidtb(0).next_year_money / ratio_val)
+                    first_val = Math.Ceiling(ele_total * eskidtb(0).first_year_money / ratio_val)
+                    next_val = Math.Ceiling(ele_total * eskidtb(0).next_year_money / ratio_val)
                 End If
             End If
 
@@ -405,9 +407,9 @@ Partial Public Class Form1
                 up_tele_val6 = System.Math.Pow((1 + rise_rate / 100), kyao) * next_val
 
             End If
-            ' Not yet in school. The values set above are replaced, with year one starting ind1
-            ' years after the base date.
-            If cap_data(0).sch_status_mno = "" Then
+            ' Not yet in elementary school. The values set above are replaced, with year one
+            ' starting ind1 years after the base date.
+            If cap_data(0).sch_status_mno = "" Or cap_data(0).sch_status_mno = "幼稚園" Then
 
                 Dim nyear1 As Double
 
