@@ -9,13 +9,15 @@ Partial Public Class Form1
     ''' Recomputes the three middle-school yearly fees and their increased prices from the amount in
     ''' subinc_chi_edu_mid_school_val1. It saves them, refreshes the education totals and reruns the
     ''' overall calculation. An empty result from any read below makes its (0) index throw, and
-    ''' non-numeric key or amount text makes CInt or CDbl throw.
+    ''' non-numeric key text makes CInt throw.
     ''' </summary>
     Private Sub subinc_chi_edu_mid_school_val1_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles subinc_chi_edu_mid_school_val1.Validated
         ' Pending edits are committed and saved first, because the reads below query the database.
         ' Reading before saving would compute from the older stored values.
         Me.Eme_chi_edu_tbl4_1BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
+        Dim mid_total As Double
+        Double.TryParse(subinc_chi_edu_mid_school_val1.Text, mid_total)
         Dim Eme_chi_edu_tbl4_1DataTable = Me.Eme_chi_edu_tbl4_1TableAdapter.GetData(CInt(Me.plan_sel_family_no.Text), _
                                                                                     CInt(Me.sel_fami_pat_no.Text))
 
@@ -62,7 +64,7 @@ Partial Public Class Form1
                     ' Remaining years = school_age - grade + 1. E.g. school_age 3, grade 2 and
                     ' amount 100000 give 2 years of 50000. Ceiling rounds each share up, so the
                     ' shares can total slightly more than the input.
-                    entu_height1 = Math.Ceiling(CDbl(subinc_chi_edu_mid_school_val1.Text) / (edu_mstRows(0).school_age - Eme_chi_edu_tbl4_1DataTable(0).sch_status_grade + 1))
+                    entu_height1 = Math.Ceiling(mid_total / (edu_mstRows(0).school_age - Eme_chi_edu_tbl4_1DataTable(0).sch_status_grade + 1))
                     entu_height2 = entu_height1
                 Else
                     ' Before entering, or in the first year, the amount is split in the ratio of
@@ -70,8 +72,8 @@ Partial Public Class Form1
                     ' school_age 3 gives j = 500, so 100000 becomes 60000 for year one and 20000
                     ' for each later year. A j of 0 yields NaN or infinity, not an exception.
                     Dim j As Double = (edu_mstRows(0).first_year_money + edu_mstRows(0).next_year_money * (edu_mstRows(0).school_age - 1))
-                    entu_height1 = Math.Ceiling(CDbl(subinc_chi_edu_mid_school_val1.Text) * edu_mstRows(0).first_year_money / j)
-                    entu_height2 = Math.Ceiling(CDbl(subinc_chi_edu_mid_school_val1.Text) * edu_mstRows(0).next_year_money / j)
+                    entu_height1 = Math.Ceiling(mid_total * edu_mstRows(0).first_year_money / j)
+                    entu_height2 = Math.Ceiling(mid_total * edu_mstRows(0).next_year_money / j)
                 End If
             ElseIf Eme_chi_edu_tbl4_1DataTable(0).sch_status_mno = "大学" Or Eme_chi_edu_tbl4_1DataTable(0).sch_status_mno = "高校" Then
                 ' The child is already past middle school, so no middle-school fee remains and
@@ -81,8 +83,8 @@ Partial Public Class Form1
 
             Else
                 Dim j As Double = (edu_mstRows(0).first_year_money + edu_mstRows(0).next_year_money * (edu_mstRows(0).school_age - 1))
-                entu_height1 = Math.Ceiling(CDbl(subinc_chi_edu_mid_school_val1.Text) * edu_mstRows(0).first_year_money / j)
-                entu_height2 = Math.Ceiling(CDbl(subinc_chi_edu_mid_school_val1.Text) * edu_mstRows(0).next_year_money / j)
+                entu_height1 = Math.Ceiling(mid_total * edu_mstRows(0).first_year_money / j)
+                entu_height2 = Math.Ceiling(mid_total * edu_mstRows(0).next_year_money / j)
             End If
             ' child_edu_age is the number of years of increase applied to a yearly value; the
             ' current year is 0.
@@ -131,7 +133,7 @@ Partial Public Class Form1
             ' This block runs after the grade blocks, so for a child not yet in middle school it
             ' overwrites whatever they set. If it ran earlier, a grade block could replace the
             ' age-based offsets.
-            If Eme_chi_edu_tbl4_1DataTable(0).sch_status_mno = "" Or Eme_chi_edu_tbl4_1DataTable(0).sch_status_mno = "小学校" Then
+            If Eme_chi_edu_tbl4_1DataTable(0).sch_status_mno = "" Or Eme_chi_edu_tbl4_1DataTable(0).sch_status_mno = "幼稚園" Or Eme_chi_edu_tbl4_1DataTable(0).sch_status_mno = "小学校" Then
                 ' With no birthday, nenn starts at 0, so the offset becomes 13, or 14 after the
                 ' base-date adjustment.
                 If Fam_stru_tbl1Rows(0).Isfam_birthdayNull = False Then
@@ -215,6 +217,8 @@ Partial Public Class Form1
     Private Sub subinc_chi_edu_high_school_val1_Validated(sender As Object, e As EventArgs) Handles subinc_chi_edu_high_school_val1.Validated
         Me.Eme_chi_edu_tbl4_1BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
+        Dim high_total As Double
+        Double.TryParse(subinc_chi_edu_high_school_val1.Text, high_total)
         Dim Eme_chi_edu_tbl4_1DataTable = Me.Eme_chi_edu_tbl4_1TableAdapter.GetData(CInt(Me.plan_sel_family_no.Text), _
                                                                                     CInt(Me.sel_fami_pat_no.Text))
 
@@ -255,12 +259,12 @@ Partial Public Class Form1
                 ' Only a child already in high school gets the even split of the remaining years.
                 ' 大学 gets zero, and every other status, 中学校 included, gets the ratio split.
                 If Eme_chi_edu_tbl4_1DataTable(0).sch_status_grade <> 1 Then
-                    entu_height1 = Math.Ceiling(CDbl(subinc_chi_edu_high_school_val1.Text) / (edu_mstRows(0).school_age - Eme_chi_edu_tbl4_1DataTable(0).sch_status_grade + 1))
+                    entu_height1 = Math.Ceiling(high_total / (edu_mstRows(0).school_age - Eme_chi_edu_tbl4_1DataTable(0).sch_status_grade + 1))
                     entu_height2 = entu_height1
                 Else
                     Dim j As Double = (edu_mstRows(0).first_year_money + edu_mstRows(0).next_year_money * (edu_mstRows(0).school_age - 1))
-                    entu_height1 = Math.Ceiling(CDbl(subinc_chi_edu_high_school_val1.Text) * edu_mstRows(0).first_year_money / j)
-                    entu_height2 = Math.Ceiling(CDbl(subinc_chi_edu_high_school_val1.Text) * edu_mstRows(0).next_year_money / j)
+                    entu_height1 = Math.Ceiling(high_total * edu_mstRows(0).first_year_money / j)
+                    entu_height2 = Math.Ceiling(high_total * edu_mstRows(0).next_year_money / j)
                 End If
 
             ElseIf Eme_chi_edu_tbl4_1DataTable(0).sch_status_mno = "大学" Then
@@ -270,8 +274,8 @@ Partial Public Class Form1
 
             Else
                 Dim j As Double = (edu_mstRows(0).first_year_money + edu_mstRows(0).next_year_money * (edu_mstRows(0).school_age - 1))
-                entu_height1 = Math.Ceiling(CDbl(subinc_chi_edu_high_school_val1.Text) * edu_mstRows(0).first_year_money / j)
-                entu_height2 = Math.Ceiling(CDbl(subinc_chi_edu_high_school_val1.Text) * edu_mstRows(0).next_year_money / j)
+                entu_height1 = Math.Ceiling(high_total * edu_mstRows(0).first_year_money / j)
+                entu_height2 = Math.Ceiling(high_total * edu_mstRows(0).next_year_money / j)
             End If
             child_edu_age = 0
             If Eme_chi_edu_tbl4_1DataTable(0).sch_status_grade = 3 Then
@@ -312,7 +316,7 @@ Partial Public Class Form1
             End If
             ' Unlike the middle-school handler, a child still in 中学校 is also priced by age here,
             ' since all the high-school years lie ahead.
-            If Eme_chi_edu_tbl4_1DataTable(0).sch_status_mno = "" Or Eme_chi_edu_tbl4_1DataTable(0).sch_status_mno = "小学校" Or Eme_chi_edu_tbl4_1DataTable(0).sch_status_mno = "中学校" Then
+            If Eme_chi_edu_tbl4_1DataTable(0).sch_status_mno = "" Or Eme_chi_edu_tbl4_1DataTable(0).sch_status_mno = "幼稚園" Or Eme_chi_edu_tbl4_1DataTable(0).sch_status_mno = "小学校" Or Eme_chi_edu_tbl4_1DataTable(0).sch_status_mno = "中学校" Then
                 If Fam_stru_tbl1Rows(0).Isfam_birthdayNull = False Then
                     Dim work_fam_bart As String()
                     Dim work_fam_birthday As String = Fam_stru_tbl1Rows(0).fam_birthday
