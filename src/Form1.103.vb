@@ -32,6 +32,8 @@ Partial Public Class Form1
         ' below. Otherwise they would read the cost as it was before this edit.
         Me.Eme_chi_edu_tbl4_1BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
+        Dim college_total As Double
+        Double.TryParse(subinc_chi_edu_college_school_val1.Text, college_total)
 
         Dim eme_chi_edu_table As moneyDataSet.eme_chi_edu_tbl4_1DataTable = _
             Me.Eme_chi_edu_tbl4_1TableAdapter.GetData(CInt(plan_sel_family_no.Text), CInt(sel_fami_pat_no.Text))
@@ -92,7 +94,7 @@ Partial Public Class Form1
                             ' years left and rounded up. Example: 3,000,000 with school_age 4 and
                             ' grade 2 gives 3 years of 1,000,000. If the grade exceeds school_age,
                             ' dayear and otheryear stay 0.
-                            dayear = Math.Ceiling(CDbl(subinc_chi_edu_college_school_val1.Text) / (edu_table(0).school_age - eme_chi_edu_table(0).sch_status_grade + 1))
+                            dayear = Math.Ceiling(college_total / (edu_table(0).school_age - eme_chi_edu_table(0).sch_status_grade + 1))
                             otheryear = dayear
                         End If
                     Else
@@ -104,12 +106,12 @@ Partial Public Class Form1
                             ' and otheryear 1,600,000. Rounding up can make the yearly sum
                             ' slightly exceed the entered cost.
                             almoney = edu_table(0).first_year_money + edu_table(0).send_money + (edu_table(0).next_year_money + edu_table(0).send_money) * (edu_table(0).school_age - 1)
-                            dayear = Math.Ceiling(CDbl(subinc_chi_edu_college_school_val1.Text) * (edu_table(0).first_year_money + edu_table(0).send_money) / almoney)
-                            otheryear = Math.Ceiling(CDbl(subinc_chi_edu_college_school_val1.Text) * (edu_table(0).next_year_money + edu_table(0).send_money) / almoney)
+                            dayear = Math.Ceiling(college_total * (edu_table(0).first_year_money + edu_table(0).send_money) / almoney)
+                            otheryear = Math.Ceiling(college_total * (edu_table(0).next_year_money + edu_table(0).send_money) / almoney)
                         Else
                             almoney = edu_table(0).first_year_money + edu_table(0).next_year_money * (edu_table(0).school_age - 1)
-                            dayear = Math.Ceiling(CDbl(subinc_chi_edu_college_school_val1.Text) * CDbl(edu_table(0).first_year_money) / almoney)
-                            otheryear = Math.Ceiling(CDbl(subinc_chi_edu_college_school_val1.Text) * CDbl(edu_table(0).next_year_money) / almoney)
+                            dayear = Math.Ceiling(college_total * CDbl(edu_table(0).first_year_money) / almoney)
+                            otheryear = Math.Ceiling(college_total * CDbl(edu_table(0).next_year_money) / almoney)
                         End If
                     End If
                 Else
@@ -117,12 +119,12 @@ Partial Public Class Form1
                     ' not "大学".
                     If eme_chi_edu_table(0).area_mno = "仕送り" Then
                         almoney = edu_table(0).first_year_money + edu_table(0).send_money + (edu_table(0).next_year_money + edu_table(0).send_money) * (edu_table(0).school_age - 1)
-                        dayear = Math.Ceiling(CDbl(subinc_chi_edu_college_school_val1.Text) * (edu_table(0).first_year_money + edu_table(0).send_money) / almoney)
-                        otheryear = Math.Ceiling(CDbl(subinc_chi_edu_college_school_val1.Text) * (edu_table(0).next_year_money + edu_table(0).send_money) / almoney)
+                        dayear = Math.Ceiling(college_total * (edu_table(0).first_year_money + edu_table(0).send_money) / almoney)
+                        otheryear = Math.Ceiling(college_total * (edu_table(0).next_year_money + edu_table(0).send_money) / almoney)
                     Else
                         almoney = edu_table(0).first_year_money + edu_table(0).next_year_money * (edu_table(0).school_age - 1)
-                        dayear = Math.Ceiling(CDbl(subinc_chi_edu_college_school_val1.Text) * edu_table(0).first_year_money / almoney)
-                        otheryear = Math.Ceiling(CDbl(subinc_chi_edu_college_school_val1.Text) * edu_table(0).next_year_money / almoney)
+                        dayear = Math.Ceiling(college_total * edu_table(0).first_year_money / almoney)
+                        otheryear = Math.Ceiling(college_total * edu_table(0).next_year_money / almoney)
                     End If
                 End If
             End If
@@ -291,7 +293,7 @@ Partial Public Class Form1
             ' intyear, where intyear is the age the child reaches in the school year that holds
             ' the base date. Per the tests below, that school year starts on April 2. Year one is
             ' the school year in which the child turns 19.
-            If eme_chi_edu_table(0).sch_status_mno = "" Or eme_chi_edu_table(0).sch_status_mno = "小学校" Or eme_chi_edu_table(0).sch_status_mno = "中学校" Or eme_chi_edu_table(0).sch_status_mno = "高校" Then
+            If eme_chi_edu_table(0).sch_status_mno = "" Or eme_chi_edu_table(0).sch_status_mno = "幼稚園" Or eme_chi_edu_table(0).sch_status_mno = "小学校" Or eme_chi_edu_table(0).sch_status_mno = "中学校" Or eme_chi_edu_table(0).sch_status_mno = "高校" Then
                 Dim intyear As Double
                 Dim fam_birthday_str() As String
                 Dim age As Integer
