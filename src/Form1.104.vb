@@ -290,6 +290,8 @@ Partial Public Class Form1
         ' The edit is committed and saved first because the rows below are read again from the
         ' database; without this the calculation would use the previous values.
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
+        Dim ele_total As Double
+        Double.TryParse(subinc_chi_edu_ele_school_val2.Text, ele_total)
 
         Dim child_edu_tbl As moneyDataSet.eme_chi_edu_tbl4_2DataTable
         ' Every later step reads only the first row, so an empty result throws.
@@ -336,9 +338,8 @@ Partial Public Class Form1
 
                     ' A child already in elementary school above grade 1 spreads the entered
                     ' amount evenly over the remaining years, rounded up. Example: school_age 6,
-                    ' grade 4 and an entry of 100000 give 3 years at 33334 each. The Text is
-                    ' converted implicitly, so a non-numeric entry throws here.
-                    ele_school_val1 = System.Math.Ceiling(Me.subinc_chi_edu_ele_school_val2.Text / CDbl((edu_mst(0).school_age - child_edu_tbl(0).sch_status_grade + 1)))
+                    ' grade 4 and an entry of 100000 give 3 years at 33334 each.
+                    ele_school_val1 = System.Math.Ceiling(ele_total / CDbl((edu_mst(0).school_age - child_edu_tbl(0).sch_status_grade + 1)))
                     ele_school_val2 = ele_school_val1
                 Else
 
@@ -349,9 +350,9 @@ Partial Public Class Form1
                     ' Both shares are rounded up, so their sum can slightly exceed the entry.
                     all = (edu_mst(0).first_year_money + edu_mst(0).next_year_money * (edu_mst(0).school_age - 1))
 
-                    ele_school_val1 = System.Math.Ceiling(Me.subinc_chi_edu_ele_school_val2.Text * edu_mst(0).first_year_money / all)
+                    ele_school_val1 = System.Math.Ceiling(ele_total * edu_mst(0).first_year_money / all)
                     'MONEY BALANCE PLANNING v5.0.0 新資料7/13 
-                    ele_school_val2 = System.Math.Ceiling(Me.subinc_chi_edu_ele_school_val2.Text * edu_mst(0).next_year_money / all)
+                    ele_school_val2 = System.Math.Ceiling(ele_total * edu_mst(0).next_year_money / all)
 
                 End If
 
@@ -373,9 +374,9 @@ Partial Public Class Form1
                     Dim all As Double
                     all = (edu_mst(0).first_year_money + edu_mst(0).next_year_money * (edu_mst(0).school_age - 1))
 
-                    ele_school_val1 = System.Math.Ceiling(Me.subinc_chi_edu_ele_school_val2.Text * edu_mst(0).first_year_money / all)
+                    ele_school_val1 = System.Math.Ceiling(ele_total * edu_mst(0).first_year_money / all)
                     'MONEY BALANCE PLANNING v5.0.0 新資料7/13 
-                    ele_school_val2 = System.Math.Ceiling(Me.subinc_chi_edu_ele_school_val2.Text * edu_mst(0).next_year_money / all)
+                    ele_school_val2 = System.Math.Ceiling(ele_total * edu_mst(0).next_year_money / all)
                 End If
             End If
 
@@ -547,10 +548,10 @@ Partial Public Class Form1
 
             End If
 
-            ' A child not yet at school has no grade, so the exponent starts at the years left
+            ' For a child not yet at elementary school the exponent starts at the years left
             ' until grade 1 instead of 0. This block runs after the grade blocks and overwrites
             ' all twelve values.
-            If (child_edu_tbl(0).sch_status_mno = "") Then
+            If (child_edu_tbl(0).sch_status_mno = "") Or (child_edu_tbl(0).sch_status_mno = "幼稚園") Then
 
                 Dim calc_year As Double
 
