@@ -20,6 +20,8 @@ Partial Public Class Form1
         ' The save happens even when no master row is found later, so the entry stays stored
         ' though nothing is recomputed.
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
+        Dim ele_total As Double
+        Double.TryParse(subinc_chi_edu_ele_school_val8.Text, ele_total)
 
         ' Every Item(0) below assumes its query returns at least one row. CInt on the two text
         ' boxes throws if they are not numeric.
@@ -54,15 +56,15 @@ Partial Public Class Form1
                     ' left, which is school_age minus grade plus 1. First and next years get the
                     ' same amount. Rounding up can overshoot: 100000 over 3 years gives 33334
                     ' each, 100002 in all.
-                    ele_val_first_year = Math.Ceiling(CDbl(subinc_chi_edu_ele_school_val8.Text) / Convert.ToDouble(a_dr_edu_mst_tbl8.Item(0).school_age - a_dr_eme_chi_edu_tbl4_8.Item(0).sch_status_grade + 1))
+                    ele_val_first_year = Math.Ceiling(ele_total / Convert.ToDouble(a_dr_edu_mst_tbl8.Item(0).school_age - a_dr_eme_chi_edu_tbl4_8.Item(0).sch_status_grade + 1))
                     ele_val_next_year = ele_val_first_year
                 Else
                     '次の年の合計を出します
                     minyearfirst = Convert.ToDouble(a_dr_edu_mst_tbl8.Item(0).first_year_money + a_dr_edu_mst_tbl8.Item(0).next_year_money * (a_dr_edu_mst_tbl8.Item(0).school_age - 1))
                     '初年度
-                    ele_val_first_year = Math.Ceiling(CDbl(subinc_chi_edu_ele_school_val8.Text) * Convert.ToDouble(a_dr_edu_mst_tbl8.Item(0).first_year_money) / minyearfirst)
+                    ele_val_first_year = Math.Ceiling(ele_total * Convert.ToDouble(a_dr_edu_mst_tbl8.Item(0).first_year_money) / minyearfirst)
                     '次の年
-                    ele_val_next_year = Math.Ceiling(CDbl(subinc_chi_edu_ele_school_val8.Text) * Convert.ToDouble(a_dr_edu_mst_tbl8.Item(0).next_year_money) / minyearfirst)
+                    ele_val_next_year = Math.Ceiling(ele_total * Convert.ToDouble(a_dr_edu_mst_tbl8.Item(0).next_year_money) / minyearfirst)
 
                 End If
             ElseIf (a_dr_eme_chi_edu_tbl4_8.Item(0).sch_status_mno = "大学") Or (a_dr_eme_chi_edu_tbl4_8.Item(0).sch_status_mno = "高校") Or (a_dr_eme_chi_edu_tbl4_8.Item(0).sch_status_mno = "中学校") Then
@@ -74,9 +76,9 @@ Partial Public Class Form1
                 '次の年の合計を出します
                 minyearfirst = Convert.ToDouble(a_dr_edu_mst_tbl8.Item(0).first_year_money + a_dr_edu_mst_tbl8.Item(0).next_year_money * (a_dr_edu_mst_tbl8.Item(0).school_age - 1))
                 '初年度
-                ele_val_first_year = Math.Ceiling(CDbl(subinc_chi_edu_ele_school_val8.Text) * Convert.ToDouble(a_dr_edu_mst_tbl8.Item(0).first_year_money) / minyearfirst)
+                ele_val_first_year = Math.Ceiling(ele_total * Convert.ToDouble(a_dr_edu_mst_tbl8.Item(0).first_year_money) / minyearfirst)
                 '次の年
-                ele_val_next_year = Math.Ceiling(CDbl(subinc_chi_edu_ele_school_val8.Text) * Convert.ToDouble(a_dr_edu_mst_tbl8.Item(0).next_year_money) / minyearfirst)
+                ele_val_next_year = Math.Ceiling(ele_total * Convert.ToDouble(a_dr_edu_mst_tbl8.Item(0).next_year_money) / minyearfirst)
             End If
             ' Each yearly amount is multiplied by (1 + rate/100) ^ yearcount, where yearcount is
             ' the number of years after the base date. Example: rate 2, amount 100000, yearcount 2
@@ -208,9 +210,9 @@ Partial Public Class Form1
                 ele_school_grade6 = ele_val_next_year
                 minyear6 = Math.Pow((1 + increase_rate / 100), yearcount) * ele_val_next_year
             End If
-            ' A child not yet in school is placed by age. This block runs after the grade blocks,
-            ' so its amounts replace anything they set.
-            If (a_dr_eme_chi_edu_tbl4_8.Item(0).sch_status_mno = "") Then
+            ' A child not yet in elementary school is placed by age. This block runs after the
+            ' grade blocks, so its amounts replace anything they set.
+            If (a_dr_eme_chi_edu_tbl4_8.Item(0).sch_status_mno = "") Or (a_dr_eme_chi_edu_tbl4_8.Item(0).sch_status_mno = "幼稚園") Then
                 ' Without a birthday the birth-year steps are skipped.
                 If (Not a_dr_fam_stru_tbl.Item(0).Isfam_birthdayNull) Then
                     Dim aryValue1() As String
@@ -295,6 +297,8 @@ Partial Public Class Form1
 
         Me.Eme_chi_edu_tbl4_2BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
+        Dim mid_total As Double
+        Double.TryParse(subinc_chi_edu_mid_school_val2.Text, mid_total)
 
         Dim a_dr_eme_chi_edu_tbl4_2 As moneyDataSet.eme_chi_edu_tbl4_2DataTable = Me.Eme_chi_edu_tbl4_2TableAdapter.GetData(CInt(plan_sel_family_no.Text), CInt(sel_fami_pat_no.Text))
         Dim a_dr_fam_pat_tbl As moneyDataSet.fam_pat_tblDataTable = Me.Fam_pat_tblTableAdapter.GetDataBy1(CInt(plan_sel_family_no.Text), CInt(sel_fami_pat_no.Text))
@@ -320,15 +324,15 @@ Partial Public Class Form1
                 If (a_dr_eme_chi_edu_tbl4_2.Item(0).sch_status_grade <> 1) Then
                     ' Same even split over the remaining junior-high years. school_age 3 and grade
                     ' 2 leave 2 years, so 90001 becomes 45001 a year.
-                    mid_val_first_year = Math.Ceiling(CDbl(subinc_chi_edu_mid_school_val2.Text) / Convert.ToDouble(a_dr_edu_mst_tbl8.Item(0).school_age - a_dr_eme_chi_edu_tbl4_2.Item(0).sch_status_grade + 1))
+                    mid_val_first_year = Math.Ceiling(mid_total / Convert.ToDouble(a_dr_edu_mst_tbl8.Item(0).school_age - a_dr_eme_chi_edu_tbl4_2.Item(0).sch_status_grade + 1))
                     mid_val_next_year = mid_val_first_year
                 Else
                     '次の年の合計を出します
                     minyearfirst = Convert.ToDouble(a_dr_edu_mst_tbl8.Item(0).first_year_money + a_dr_edu_mst_tbl8.Item(0).next_year_money * (a_dr_edu_mst_tbl8.Item(0).school_age - 1))
                     '初年度
-                    mid_val_first_year = Math.Ceiling(CDbl(subinc_chi_edu_mid_school_val2.Text) * Convert.ToDouble(a_dr_edu_mst_tbl8.Item(0).first_year_money) / minyearfirst)
+                    mid_val_first_year = Math.Ceiling(mid_total * Convert.ToDouble(a_dr_edu_mst_tbl8.Item(0).first_year_money) / minyearfirst)
                     '次の年
-                    mid_val_next_year = Math.Ceiling(CDbl(subinc_chi_edu_mid_school_val2.Text) * Convert.ToDouble(a_dr_edu_mst_tbl8.Item(0).next_year_money) / minyearfirst)
+                    mid_val_next_year = Math.Ceiling(mid_total * Convert.ToDouble(a_dr_edu_mst_tbl8.Item(0).next_year_money) / minyearfirst)
 
                 End If
             ElseIf (a_dr_eme_chi_edu_tbl4_2.Item(0).sch_status_mno = "大学") Or (a_dr_eme_chi_edu_tbl4_2.Item(0).sch_status_mno = "高校") Then
@@ -340,9 +344,9 @@ Partial Public Class Form1
                 '次の年の合計を出します
                 minyearfirst = Convert.ToDouble(a_dr_edu_mst_tbl8.Item(0).first_year_money + a_dr_edu_mst_tbl8.Item(0).next_year_money * (a_dr_edu_mst_tbl8.Item(0).school_age - 1))
                 '初年度
-                mid_val_first_year = Math.Ceiling(CDbl(subinc_chi_edu_mid_school_val2.Text) * Convert.ToDouble(a_dr_edu_mst_tbl8.Item(0).first_year_money) / minyearfirst)
+                mid_val_first_year = Math.Ceiling(mid_total * Convert.ToDouble(a_dr_edu_mst_tbl8.Item(0).first_year_money) / minyearfirst)
                 '次の年
-                mid_val_next_year = Math.Ceiling(CDbl(subinc_chi_edu_mid_school_val2.Text) * Convert.ToDouble(a_dr_edu_mst_tbl8.Item(0).next_year_money) / minyearfirst)
+                mid_val_next_year = Math.Ceiling(mid_total * Convert.ToDouble(a_dr_edu_mst_tbl8.Item(0).next_year_money) / minyearfirst)
             End If
             yearcount = 0
             ' In grade 3 only the final year remains. It keeps today's price, and grades 1 and 2
@@ -384,7 +388,7 @@ Partial Public Class Form1
             ' This block must stay after the grade blocks. For a child still in elementary school
             ' in grade 1 to 3, a grade block above has already filled the amounts, and this block
             ' overwrites all three using the child's age instead.
-            If (a_dr_eme_chi_edu_tbl4_2.Item(0).sch_status_mno = "") Or (a_dr_eme_chi_edu_tbl4_2.Item(0).sch_status_mno = "小学校") Then
+            If (a_dr_eme_chi_edu_tbl4_2.Item(0).sch_status_mno = "") Or (a_dr_eme_chi_edu_tbl4_2.Item(0).sch_status_mno = "幼稚園") Or (a_dr_eme_chi_edu_tbl4_2.Item(0).sch_status_mno = "小学校") Then
                 If (Not a_dr_fam_stru_tbl.Item(0).Isfam_birthdayNull) Then
                     Dim aryValue1() As String
                     Dim val1 As String
