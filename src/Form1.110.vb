@@ -13,13 +13,15 @@ Partial Public Class Form1
     ''' splits the cost over the middle-school years and applies yearly education inflation counted
     ''' from the plan's base date. It then stores both series, refreshes the child's totals and
     ''' starts the overall recalculation. Every table read here must return a row, and both
-    ''' selection boxes and the cost box must hold numbers, or indexing, CInt or CDbl throws.
+    ''' selection boxes must hold numbers, or indexing or CInt throws.
     ''' </summary>
     Private Sub subinc_chi_edu_mid_school_val3_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles subinc_chi_edu_mid_school_val3.Validated
         ' The pending edit is committed and saved before anything is re-read, so every query below
         ' sees the current data.
         Eme_chi_edu_tbl4_3BindingSource.EndEdit()
         TableAdapterManager.UpdateAll(Me.MoneyDataSet)
+        Dim mid_total As Double
+        Double.TryParse(subinc_chi_edu_mid_school_val3.Text, mid_total)
         Dim eme_chi_edu_tbl4_3_tbl As MoneyDataSet.eme_chi_edu_tbl4_3DataTable = Eme_chi_edu_tbl4_3TableAdapter.GetData(CInt(Me.plan_sel_family_no.Text), CInt(Me.sel_fami_pat_no.Text))
 
         Dim fam_pat_tbl As MoneyDataSet.fam_pat_tblDataTable = Fam_pat_tblTableAdapter.GetDataBy1(CInt(Me.plan_sel_family_no.Text), CInt(Me.sel_fami_pat_no.Text))
@@ -50,7 +52,7 @@ Partial Public Class Form1
                     ' When the child is past the first year, the cost is split evenly over the
                     ' years left. With school_age 3 and grade 2 that is 2 years, so 100000 gives
                     ' 50000 each, rounded up.
-                    bez1 = Math.Ceiling(CDbl(Me.subinc_chi_edu_mid_school_val3.Text) / (edu_mst_tbl(0).school_age - eme_chi_edu_tbl4_3_tbl(0).sch_status_grade + 1))
+                    bez1 = Math.Ceiling(mid_total / (edu_mst_tbl(0).school_age - eme_chi_edu_tbl4_3_tbl(0).sch_status_grade + 1))
                     bez2 = bez1
 
 
@@ -60,8 +62,8 @@ Partial Public Class Form1
                     ' 350000, so 700000 becomes 300000 and then 200000 per year. Ceiling can make
                     ' the parts add up to slightly more than the entered total.
                     agee1 = edu_mst_tbl(0).first_year_money + edu_mst_tbl(0).next_year_money * (edu_mst_tbl(0).school_age - 1)
-                    bez1 = Math.Ceiling(CDbl(Me.subinc_chi_edu_mid_school_val3.Text) * edu_mst_tbl(0).first_year_money / agee1)
-                    bez2 = Math.Ceiling(CDbl(Me.subinc_chi_edu_mid_school_val3.Text) * edu_mst_tbl(0).next_year_money / agee1)
+                    bez1 = Math.Ceiling(mid_total * edu_mst_tbl(0).first_year_money / agee1)
+                    bez2 = Math.Ceiling(mid_total * edu_mst_tbl(0).next_year_money / agee1)
 
 
                 End If
@@ -74,8 +76,8 @@ Partial Public Class Form1
                 ' A child with no status or in elementary school gets the same weighted split as a
                 ' first-year pupil.
                 agee1 = edu_mst_tbl(0).first_year_money + (edu_mst_tbl(0).next_year_money * (edu_mst_tbl(0).school_age - 1))
-                bez1 = Math.Ceiling(CDbl(Me.subinc_chi_edu_mid_school_val3.Text) * edu_mst_tbl(0).first_year_money / agee1)
-                bez2 = Math.Ceiling(CDbl(Me.subinc_chi_edu_mid_school_val3.Text) * edu_mst_tbl(0).next_year_money / agee1)
+                bez1 = Math.Ceiling(mid_total * edu_mst_tbl(0).first_year_money / agee1)
+                bez2 = Math.Ceiling(mid_total * edu_mst_tbl(0).next_year_money / agee1)
 
 
             End If
@@ -123,7 +125,7 @@ Partial Public Class Form1
             ' For a child not yet in middle school, this block replaces whatever the grade blocks
             ' above set. Its inflation count starts at the years left before middle school rather
             ' than at 0.
-            If eme_chi_edu_tbl4_3_tbl(0).sch_status_mno = "" Or eme_chi_edu_tbl4_3_tbl(0).sch_status_mno = "小学校" Then
+            If eme_chi_edu_tbl4_3_tbl(0).sch_status_mno = "" Or eme_chi_edu_tbl4_3_tbl(0).sch_status_mno = "幼稚園" Or eme_chi_edu_tbl4_3_tbl(0).sch_status_mno = "小学校" Then
                 If Not fam_stru_tbl(0).Isfam_birthdayNull Then
                     Dim bezsplit0 As String
                     Dim bezsplit00() As String
@@ -207,6 +209,8 @@ Partial Public Class Form1
 
         Eme_chi_edu_tbl4_4BindingSource.EndEdit()
         TableAdapterManager.UpdateAll(Me.MoneyDataSet)
+        Dim mid_total As Double
+        Double.TryParse(subinc_chi_edu_mid_school_val4.Text, mid_total)
         Dim eme_chi_edu_tbl4_4_tbl As MoneyDataSet.eme_chi_edu_tbl4_4DataTable = Eme_chi_edu_tbl4_4TableAdapter.GetData(CInt(Me.plan_sel_family_no.Text), CInt(Me.sel_fami_pat_no.Text))
 
         Dim fam_pat_tbl As MoneyDataSet.fam_pat_tblDataTable = Fam_pat_tblTableAdapter.GetDataBy1(CInt(Me.plan_sel_family_no.Text), CInt(Me.sel_fami_pat_no.Text))
@@ -232,14 +236,14 @@ Partial Public Class Form1
         If edu_mst_tbl.Rows.Count > 0 Then
             If eme_chi_edu_tbl4_4_tbl(0).sch_status_mno = "中学校" Then
                 If eme_chi_edu_tbl4_4_tbl(0).sch_status_grade <> 1 Then
-                    bez1 = Math.Ceiling(CDbl(Me.subinc_chi_edu_mid_school_val4.Text) / (edu_mst_tbl(0).school_age - eme_chi_edu_tbl4_4_tbl(0).sch_status_grade + 1))
+                    bez1 = Math.Ceiling(mid_total / (edu_mst_tbl(0).school_age - eme_chi_edu_tbl4_4_tbl(0).sch_status_grade + 1))
                     bez2 = bez1
 
 
                 Else
                     agee1 = edu_mst_tbl(0).first_year_money + edu_mst_tbl(0).next_year_money * (edu_mst_tbl(0).school_age - 1)
-                    bez1 = Math.Ceiling(CDbl(Me.subinc_chi_edu_mid_school_val4.Text) * edu_mst_tbl(0).first_year_money / agee1)
-                    bez2 = Math.Ceiling(CDbl(Me.subinc_chi_edu_mid_school_val4.Text) * edu_mst_tbl(0).next_year_money / agee1)
+                    bez1 = Math.Ceiling(mid_total * edu_mst_tbl(0).first_year_money / agee1)
+                    bez2 = Math.Ceiling(mid_total * edu_mst_tbl(0).next_year_money / agee1)
 
 
                 End If
@@ -249,8 +253,8 @@ Partial Public Class Form1
 
             Else
                 agee1 = edu_mst_tbl(0).first_year_money + (edu_mst_tbl(0).next_year_money * (edu_mst_tbl(0).school_age - 1))
-                bez1 = Math.Ceiling(CDbl(Me.subinc_chi_edu_mid_school_val4.Text) * edu_mst_tbl(0).first_year_money / agee1)
-                bez2 = Math.Ceiling(CDbl(Me.subinc_chi_edu_mid_school_val4.Text) * edu_mst_tbl(0).next_year_money / agee1)
+                bez1 = Math.Ceiling(mid_total * edu_mst_tbl(0).first_year_money / agee1)
+                bez2 = Math.Ceiling(mid_total * edu_mst_tbl(0).next_year_money / agee1)
 
 
             End If
@@ -290,7 +294,7 @@ Partial Public Class Form1
                 val067b = Math.Pow(1 + (edu_up_per / 100), sahiti) * bez2
 
             End If
-            If eme_chi_edu_tbl4_4_tbl(0).sch_status_mno = "" Or eme_chi_edu_tbl4_4_tbl(0).sch_status_mno = "小学校" Then
+            If eme_chi_edu_tbl4_4_tbl(0).sch_status_mno = "" Or eme_chi_edu_tbl4_4_tbl(0).sch_status_mno = "幼稚園" Or eme_chi_edu_tbl4_4_tbl(0).sch_status_mno = "小学校" Then
                 If Not fam_stru_tbl(0).Isfam_birthdayNull Then
                     Dim bezsplit0 As String
                     Dim bezsplit00() As String
