@@ -22,6 +22,8 @@ Partial Public Class Form1
         Me.Eme_chi_edu_tbl4_5BindingSource.EndEdit()
 
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
+        Dim mid_total As Double
+        Double.TryParse(subinc_chi_edu_mid_school_val5.Text, mid_total)
 
         Dim vEme_chi_edu_tbl4_5 As moneyDataSet.eme_chi_edu_tbl4_5DataTable
         ' Each lookup is indexed with (0), so each query must return at least one row. An empty
@@ -62,7 +64,7 @@ Partial Public Class Form1
                     ' A pupil already past the first year spreads the amount evenly over the
                     ' remaining years, rounded up. Example: school_age 3, grade 2, amount 100000
                     ' gives 2 years of 50000.
-                    val1 = System.Math.Ceiling((CDbl(subinc_chi_edu_mid_school_val5.Text()) / Convert.ToDouble(Vedu_mst_tbl(0).school_age - vEme_chi_edu_tbl4_5(0).sch_status_grade + 1)))
+                    val1 = System.Math.Ceiling((mid_total / Convert.ToDouble(Vedu_mst_tbl(0).school_age - vEme_chi_edu_tbl4_5(0).sch_status_grade + 1)))
                     val2 = val1
                 Else
                     ' Otherwise the amount is weighted by the master's first-year and later-year
@@ -72,8 +74,8 @@ Partial Public Class Form1
                     ' Continuing the example, an amount of 70000 gives val1 = 30000 and val2 =
                     ' 20000. Because of Ceiling, the yearly parts can add up to slightly more than
                     ' the amount entered. A sum_col2_y of 0 gives an infinite or NaN share.
-                    val1 = System.Math.Ceiling(CDbl(subinc_chi_edu_mid_school_val5.Text()) * Convert.ToDouble(Vedu_mst_tbl(0).first_year_money) / sum_col2_y)
-                    val2 = System.Math.Ceiling(CDbl(subinc_chi_edu_mid_school_val5.Text()) * Convert.ToDouble(Vedu_mst_tbl(0).next_year_money) / sum_col2_y)
+                    val1 = System.Math.Ceiling(mid_total * Convert.ToDouble(Vedu_mst_tbl(0).first_year_money) / sum_col2_y)
+                    val2 = System.Math.Ceiling(mid_total * Convert.ToDouble(Vedu_mst_tbl(0).next_year_money) / sum_col2_y)
                 End If
             Else
                 ' A pupil already in high school or university gets zero for every junior-high
@@ -83,8 +85,8 @@ Partial Public Class Form1
                     val2 = val1
                 Else
                     sum_col2_y = Convert.ToDouble(Vedu_mst_tbl(0).first_year_money + Vedu_mst_tbl(0).next_year_money * (Vedu_mst_tbl(0).school_age - 1))
-                    val1 = System.Math.Ceiling(CDbl(subinc_chi_edu_mid_school_val5.Text()) * Convert.ToDouble(Vedu_mst_tbl(0).first_year_money) / sum_col2_y)
-                    val2 = System.Math.Ceiling(CDbl(subinc_chi_edu_mid_school_val5.Text()) * Convert.ToDouble(Vedu_mst_tbl(0).next_year_money) / sum_col2_y)
+                    val1 = System.Math.Ceiling(mid_total * Convert.ToDouble(Vedu_mst_tbl(0).first_year_money) / sum_col2_y)
+                    val2 = System.Math.Ceiling(mid_total * Convert.ToDouble(Vedu_mst_tbl(0).next_year_money) / sum_col2_y)
                 End If
             End If
 
@@ -135,7 +137,7 @@ Partial Public Class Form1
                 five_mon_upval = (1 + ver_up_per / 100) ^ year_cnt * val2
             End If
             '小学生の場合
-            If vEme_chi_edu_tbl4_5(0).sch_status_mno = "" Or vEme_chi_edu_tbl4_5(0).sch_status_mno = "小学校" Then
+            If vEme_chi_edu_tbl4_5(0).sch_status_mno = "" Or vEme_chi_edu_tbl4_5(0).sch_status_mno = "幼稚園" Or vEme_chi_edu_tbl4_5(0).sch_status_mno = "小学校" Then
                 ' This block runs after the grade blocks and replaces all six values, so it must
                 ' stay last. It starts inflation at ky_cnt years ahead instead of 0. With no
                 ' birthday on record, baseMonth stays 0, so ky_cnt becomes 13 or 14.
@@ -230,6 +232,8 @@ Partial Public Class Form1
         Me.Eme_chi_edu_tbl4_6BindingSource.EndEdit()
 
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
+        Dim mid_total As Double
+        Double.TryParse(subinc_chi_edu_mid_school_val6.Text, mid_total)
 
         Dim vEme_chi_edu_tbl4_6 As moneyDataSet.eme_chi_edu_tbl4_6DataTable
         vEme_chi_edu_tbl4_6 = Me.Eme_chi_edu_tbl4_6TableAdapter.GetData(plan_sel_family_no.Text(), sel_fami_pat_no.Text())
@@ -260,12 +264,12 @@ Partial Public Class Form1
         If Vedu_mst_tbl.Rows.Count > 0 Then
             If vEme_chi_edu_tbl4_6(0).sch_status_mno = "中学校" Then
                 If vEme_chi_edu_tbl4_6(0).sch_status_grade <> 1 Then
-                    val1 = System.Math.Ceiling((CDbl(subinc_chi_edu_mid_school_val6.Text()) / Convert.ToDouble(Vedu_mst_tbl(0).school_age - vEme_chi_edu_tbl4_6(0).sch_status_grade + 1)))
+                    val1 = System.Math.Ceiling((mid_total / Convert.ToDouble(Vedu_mst_tbl(0).school_age - vEme_chi_edu_tbl4_6(0).sch_status_grade + 1)))
                     val2 = val1
                 Else
                     sum_col2_y = Convert.ToDouble(Vedu_mst_tbl(0).first_year_money + Vedu_mst_tbl(0).next_year_money * (Vedu_mst_tbl(0).school_age - 1))
-                    val1 = System.Math.Ceiling(CDbl(subinc_chi_edu_mid_school_val6.Text()) * Convert.ToDouble(Vedu_mst_tbl(0).first_year_money) / sum_col2_y)
-                    val2 = System.Math.Ceiling(CDbl(subinc_chi_edu_mid_school_val6.Text()) * Convert.ToDouble(Vedu_mst_tbl(0).next_year_money) / sum_col2_y)
+                    val1 = System.Math.Ceiling(mid_total * Convert.ToDouble(Vedu_mst_tbl(0).first_year_money) / sum_col2_y)
+                    val2 = System.Math.Ceiling(mid_total * Convert.ToDouble(Vedu_mst_tbl(0).next_year_money) / sum_col2_y)
                 End If
             Else
                 If vEme_chi_edu_tbl4_6(0).sch_status_mno = "大学" Or vEme_chi_edu_tbl4_6(0).sch_status_mno = "高校" Then
@@ -273,8 +277,8 @@ Partial Public Class Form1
                     val2 = val1
                 Else
                     sum_col2_y = Convert.ToDouble(Vedu_mst_tbl(0).first_year_money + Vedu_mst_tbl(0).next_year_money * (Vedu_mst_tbl(0).school_age - 1))
-                    val1 = System.Math.Ceiling(CDbl(subinc_chi_edu_mid_school_val6.Text()) * Convert.ToDouble(Vedu_mst_tbl(0).first_year_money) / sum_col2_y)
-                    val2 = System.Math.Ceiling(CDbl(subinc_chi_edu_mid_school_val6.Text()) * Convert.ToDouble(Vedu_mst_tbl(0).next_year_money) / sum_col2_y)
+                    val1 = System.Math.Ceiling(mid_total * Convert.ToDouble(Vedu_mst_tbl(0).first_year_money) / sum_col2_y)
+                    val2 = System.Math.Ceiling(mid_total * Convert.ToDouble(Vedu_mst_tbl(0).next_year_money) / sum_col2_y)
                 End If
             End If
 
@@ -320,7 +324,7 @@ Partial Public Class Form1
                 five_mon_upval = (1 + ver_up_per / 100) ^ year_cnt * val2
             End If
             '小学生の場合
-            If vEme_chi_edu_tbl4_6(0).sch_status_mno = "" Or vEme_chi_edu_tbl4_6(0).sch_status_mno = "小学校" Then
+            If vEme_chi_edu_tbl4_6(0).sch_status_mno = "" Or vEme_chi_edu_tbl4_6(0).sch_status_mno = "幼稚園" Or vEme_chi_edu_tbl4_6(0).sch_status_mno = "小学校" Then
                 If Not Vfam_stru_tbl(0).Isfam_birthdayNull() Then
                     Dim chil_birth() As String
                     Dim birth_date_str As String
