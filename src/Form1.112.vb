@@ -21,6 +21,8 @@ Partial Public Class Form1
         ' without the save they would still hold the previous total.
         Me.Eme_chi_edu_tbl4_7BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
+        Dim mid_total As Double
+        Double.TryParse(subinc_chi_edu_mid_school_val7.Text, mid_total)
         ' Every lookup below reads row 0, so the selection must match at least one row in each
         ' table or the indexing throws.
         Dim sub_eme_chi_edu As moneyDataSet.eme_chi_edu_tbl4_7DataTable = Eme_chi_edu_tbl4_7TableAdapter.GetData(plan_sel_family_no.Text, sel_fami_pat_no.Text)
@@ -47,17 +49,16 @@ Partial Public Class Form1
                     ' The child is already in middle school past the first grade, so the total is
                     ' spread evenly over the remaining years, the current one included. Example:
                     ' school_age 3, grade 2 and total 100001 give two years of 50001, so Ceiling
-                    ' can make the parts add up to more than the total. The entered text is
-                    ' converted implicitly, so a non-numeric entry throws here.
-                    edu_first_val = Math.Ceiling(subinc_chi_edu_mid_school_val7.Text / (sub_edu_mst(0).school_age - sub_eme_chi_edu(0).sch_status_grade + 1))
+                    ' can make the parts add up to more than the total.
+                    edu_first_val = Math.Ceiling(mid_total / (sub_edu_mst(0).school_age - sub_eme_chi_edu(0).sch_status_grade + 1))
                     edu_next_val = edu_first_val
                 Else
                     ' The first year is weighted by first_year_money and every later year by
                     ' next_year_money. Example: weights 150 and 100 with school_age 3 give 350, so
                     ' a total of 350000 splits into 150000, then 100000 twice.
                     hyou_all = sub_edu_mst(0).first_year_money + sub_edu_mst(0).next_year_money * (sub_edu_mst(0).school_age - 1)
-                    edu_first_val = Math.Ceiling(subinc_chi_edu_mid_school_val7.Text * sub_edu_mst(0).first_year_money / hyou_all)
-                    edu_next_val = Math.Ceiling(subinc_chi_edu_mid_school_val7.Text * sub_edu_mst(0).next_year_money / hyou_all)
+                    edu_first_val = Math.Ceiling(mid_total * sub_edu_mst(0).first_year_money / hyou_all)
+                    edu_next_val = Math.Ceiling(mid_total * sub_edu_mst(0).next_year_money / hyou_all)
                 End If
             ElseIf sub_eme_chi_edu(0).sch_status_mno = "大学" Or sub_eme_chi_edu(0).sch_status_mno = "高校" Then
                 ' The child is past middle school, so nothing is left to spend.
@@ -65,8 +66,8 @@ Partial Public Class Form1
                 edu_next_val = edu_first_val
             Else
                 hyou_all = sub_edu_mst(0).first_year_money + sub_edu_mst(0).next_year_money * (sub_edu_mst(0).school_age - 1)
-                edu_first_val = Math.Ceiling(subinc_chi_edu_mid_school_val7.Text * sub_edu_mst(0).first_year_money / hyou_all)
-                edu_next_val = Math.Ceiling(subinc_chi_edu_mid_school_val7.Text * sub_edu_mst(0).next_year_money / hyou_all)
+                edu_first_val = Math.Ceiling(mid_total * sub_edu_mst(0).first_year_money / hyou_all)
+                edu_next_val = Math.Ceiling(mid_total * sub_edu_mst(0).next_year_money / hyou_all)
             End If
             Dim val_point As Double = 0
             Dim val1 As Double = 0
@@ -112,7 +113,7 @@ Partial Public Class Form1
             Dim all_ch_mae_age As Double
             ' Not yet in middle school. These values replace whatever the grade blocks set,
             ' because here the exponent comes from age rather than grade.
-            If sub_eme_chi_edu(0).sch_status_mno = "" Or sub_eme_chi_edu(0).sch_status_mno = "小学校" Then
+            If sub_eme_chi_edu(0).sch_status_mno = "" Or sub_eme_chi_edu(0).sch_status_mno = "幼稚園" Or sub_eme_chi_edu(0).sch_status_mno = "小学校" Then
 
                 ' With no birthday the age stays 0, so the first year is projected 13 periods out,
                 ' or 14 after the base-date step below.
@@ -189,6 +190,8 @@ Partial Public Class Form1
         ' The save must come before the reload, or the old total would be split.
         Me.Eme_chi_edu_tbl4_8BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
+        Dim mid_total As Double
+        Double.TryParse(subinc_chi_edu_mid_school_val8.Text, mid_total)
         Dim sub_eme_chi_edu As moneyDataSet.eme_chi_edu_tbl4_8DataTable = Eme_chi_edu_tbl4_8TableAdapter.GetData(plan_sel_family_no.Text, sel_fami_pat_no.Text)
         Dim sub_fam_pat As moneyDataSet.fam_pat_tblDataTable = Fam_pat_tblTableAdapter.GetDataBy1(plan_sel_family_no.Text, sel_fami_pat_no.Text)
         Dim base_dates() As String = Split(sub_fam_pat(0).base_date, "/")
@@ -207,20 +210,20 @@ Partial Public Class Form1
         If sub_edu_mst.Rows.Count > 0 Then
             If sub_eme_chi_edu(0).sch_status_mno = "中学校" Then
                 If sub_eme_chi_edu(0).sch_status_grade <> 1 Then
-                    edu_first_val = Math.Ceiling(subinc_chi_edu_mid_school_val8.Text / (sub_edu_mst(0).school_age - sub_eme_chi_edu(0).sch_status_grade + 1))
+                    edu_first_val = Math.Ceiling(mid_total / (sub_edu_mst(0).school_age - sub_eme_chi_edu(0).sch_status_grade + 1))
                     edu_next_val = edu_first_val
                 Else
                     hyou_all = sub_edu_mst(0).first_year_money + sub_edu_mst(0).next_year_money * (sub_edu_mst(0).school_age - 1)
-                    edu_first_val = Math.Ceiling(subinc_chi_edu_mid_school_val8.Text * sub_edu_mst(0).first_year_money / hyou_all)
-                    edu_next_val = Math.Ceiling(subinc_chi_edu_mid_school_val8.Text * sub_edu_mst(0).next_year_money / hyou_all)
+                    edu_first_val = Math.Ceiling(mid_total * sub_edu_mst(0).first_year_money / hyou_all)
+                    edu_next_val = Math.Ceiling(mid_total * sub_edu_mst(0).next_year_money / hyou_all)
                 End If
             ElseIf sub_eme_chi_edu(0).sch_status_mno = "大学" Or sub_eme_chi_edu(0).sch_status_mno = "高校" Then
                 edu_first_val = 0
                 edu_next_val = edu_first_val
             Else
                 hyou_all = sub_edu_mst(0).first_year_money + sub_edu_mst(0).next_year_money * (sub_edu_mst(0).school_age - 1)
-                edu_first_val = Math.Ceiling(subinc_chi_edu_mid_school_val8.Text * sub_edu_mst(0).first_year_money / hyou_all)
-                edu_next_val = Math.Ceiling(subinc_chi_edu_mid_school_val8.Text * sub_edu_mst(0).next_year_money / hyou_all)
+                edu_first_val = Math.Ceiling(mid_total * sub_edu_mst(0).first_year_money / hyou_all)
+                edu_next_val = Math.Ceiling(mid_total * sub_edu_mst(0).next_year_money / hyou_all)
             End If
             Dim val_point As Double = 0
             Dim val1 As Double = 0
@@ -263,7 +266,7 @@ Partial Public Class Form1
             Dim all_ch_mae_age As Double
             ' These values replace the grade-based ones, with the exponent taken from age, as in
             ' the scenario 7 handler.
-            If sub_eme_chi_edu(0).sch_status_mno = "" Or sub_eme_chi_edu(0).sch_status_mno = "小学校" Then
+            If sub_eme_chi_edu(0).sch_status_mno = "" Or sub_eme_chi_edu(0).sch_status_mno = "幼稚園" Or sub_eme_chi_edu(0).sch_status_mno = "小学校" Then
 
                 If Not sub_fami_stru(0).Isfam_birthdayNull = True Then
                     Dim fam_birthday_date As String = sub_fami_stru(0).fam_birthday
