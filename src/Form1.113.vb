@@ -14,6 +14,8 @@ Partial Public Class Form1
         ' read back with GetData and would otherwise be the old value.
         Eme_chi_edu_tbl4_2BindingSource.EndEdit()
         TableAdapterManager.UpdateAll(MoneyDataSet)
+        Dim high_total As Double
+        Double.TryParse(subinc_chi_edu_high_school_val2.Text, high_total)
 
         Dim datatable5_2 As moneyDataSet.eme_chi_edu_tbl4_2DataTable = Eme_chi_edu_tbl4_2TableAdapter.GetData(plan_sel_family_no.Text, sel_fami_pat_no.Text)
 
@@ -44,7 +46,7 @@ Partial Public Class Form1
                     ' Past the first grade, the input is split evenly over the years left,
                     ' counting the current one. Example: school_age 3, grade 2, input 1000000
                     ' gives 500000 a year. Ceiling rounds each part up to a whole unit.
-                    school_up_val = Math.Ceiling((CDbl(subinc_chi_edu_high_school_val2.Text) / ((six_edumst_tbl(0).school_age) - CDec(datatable5_2(0).sch_status_grade) + 1)))
+                    school_up_val = Math.Ceiling((high_total / ((six_edumst_tbl(0).school_age) - CDec(datatable5_2(0).sch_status_grade) + 1)))
                     sh_next_school_year_up_val = school_up_val
                 Else
                     ' The first year is weighted by first_year_money and each later year by
@@ -52,9 +54,8 @@ Partial Public Class Form1
                     ' input of 700000 splits into 300000 for the first year and 200000 for each
                     ' later year. Ceiling can make the parts sum above the input.
                     next_year_mon = six_edumst_tbl(0).first_year_money + (six_edumst_tbl(0).next_year_money * (six_edumst_tbl(0).school_age - 1))
-                    ' CDbl throws on empty or non-numeric text in the text box.
-                    school_up_val = Math.Ceiling(((CDbl(subinc_chi_edu_high_school_val2.Text) * CDbl(six_edumst_tbl(0).first_year_money)) / next_year_mon))
-                    sh_next_school_year_up_val = Math.Ceiling(((CDbl(subinc_chi_edu_high_school_val2.Text) * CDbl(six_edumst_tbl(0).next_year_money)) / next_year_mon))
+                    school_up_val = Math.Ceiling(((high_total * CDbl(six_edumst_tbl(0).first_year_money)) / next_year_mon))
+                    sh_next_school_year_up_val = Math.Ceiling(((high_total * CDbl(six_edumst_tbl(0).next_year_money)) / next_year_mon))
                 End If
             ElseIf datatable5_2(0).sch_status_mno = "大学" Then
                 ' For "大学" both amounts are 0, so the zeros below are saved.
@@ -64,8 +65,8 @@ Partial Public Class Form1
                 ' Any other status, including blank, "小学校" and "中学校", uses the same weighting as
                 ' grade 1.
                 next_year_mon = six_edumst_tbl(0).first_year_money + (six_edumst_tbl(0).next_year_money * (six_edumst_tbl(0).school_age - 1))
-                school_up_val = Math.Ceiling(((CDbl(subinc_chi_edu_high_school_val2.Text) * CDbl(six_edumst_tbl(0).first_year_money)) / next_year_mon))
-                sh_next_school_year_up_val = Math.Ceiling(((CDbl(subinc_chi_edu_high_school_val2.Text) * CDbl(six_edumst_tbl(0).next_year_money)) / next_year_mon))
+                school_up_val = Math.Ceiling(((high_total * CDbl(six_edumst_tbl(0).first_year_money)) / next_year_mon))
+                sh_next_school_year_up_val = Math.Ceiling(((high_total * CDbl(six_edumst_tbl(0).next_year_money)) / next_year_mon))
             End If
 
             ' k is the number of years of growth from the base year. It goes up by one for each
@@ -119,7 +120,7 @@ Partial Public Class Form1
             ' each year is grown from the base year. Example: base year 10 years after the birth
             ' year, both dates after April 1: count 10, k 6, first high-school year × 1.02^6 at
             ' 2%.
-            If datatable5_2(0).sch_status_mno = "" Or datatable5_2(0).sch_status_mno = "小学校" Or datatable5_2(0).sch_status_mno = "中学校" Then
+            If datatable5_2(0).sch_status_mno = "" Or datatable5_2(0).sch_status_mno = "幼稚園" Or datatable5_2(0).sch_status_mno = "小学校" Or datatable5_2(0).sch_status_mno = "中学校" Then
                 Dim temp_date_count As Double
                 ' With no birthday stored the count stays 0 (or -1 after the base-date step), so k
                 ' starts at 16 or 17.
@@ -188,6 +189,8 @@ Partial Public Class Form1
     Private Sub subinc_chi_edu_high_school_val3_Validated(sender As Object, e As EventArgs) Handles subinc_chi_edu_high_school_val3.Validated
         Eme_chi_edu_tbl4_3BindingSource.EndEdit()
         TableAdapterManager.UpdateAll(MoneyDataSet)
+        Dim high_total As Double
+        Double.TryParse(subinc_chi_edu_high_school_val3.Text, high_total)
 
         Dim datatable5_2 As moneyDataSet.eme_chi_edu_tbl4_3DataTable = Eme_chi_edu_tbl4_3TableAdapter.GetData(plan_sel_family_no.Text, sel_fami_pat_no.Text)
 
@@ -209,20 +212,20 @@ Partial Public Class Form1
         If six_edumst_tbl.Rows.Count > 0 Then
             If datatable5_2(0).sch_status_mno = "高校" Then
                 If datatable5_2(0).sch_status_grade <> 1 Then
-                    school_up_val = Math.Ceiling((CDbl(subinc_chi_edu_high_school_val3.Text) / (six_edumst_tbl(0).school_age - CDec(datatable5_2(0).sch_status_grade) + 1)))
+                    school_up_val = Math.Ceiling((high_total / (six_edumst_tbl(0).school_age - CDec(datatable5_2(0).sch_status_grade) + 1)))
                     sh_next_school_year_up_val = school_up_val
                 Else
                     next_year_mon = six_edumst_tbl(0).first_year_money + (six_edumst_tbl(0).next_year_money * (six_edumst_tbl(0).school_age - 1))
-                    school_up_val = Math.Ceiling(((CDbl(subinc_chi_edu_high_school_val3.Text) * CDbl(six_edumst_tbl(0).first_year_money)) / next_year_mon))
-                    sh_next_school_year_up_val = Math.Ceiling(((CDbl(subinc_chi_edu_high_school_val3.Text) * CDbl(six_edumst_tbl(0).next_year_money)) / next_year_mon))
+                    school_up_val = Math.Ceiling(((high_total * CDbl(six_edumst_tbl(0).first_year_money)) / next_year_mon))
+                    sh_next_school_year_up_val = Math.Ceiling(((high_total * CDbl(six_edumst_tbl(0).next_year_money)) / next_year_mon))
                 End If
             ElseIf datatable5_2(0).sch_status_mno = "大学" Then
                 school_up_val = 0
                 sh_next_school_year_up_val = school_up_val
             Else
                 next_year_mon = six_edumst_tbl(0).first_year_money + (six_edumst_tbl(0).next_year_money * (six_edumst_tbl(0).school_age - 1))
-                school_up_val = Math.Ceiling(((CDbl(subinc_chi_edu_high_school_val3.Text) * CDbl(six_edumst_tbl(0).first_year_money)) / next_year_mon))
-                sh_next_school_year_up_val = Math.Ceiling(((CDbl(subinc_chi_edu_high_school_val3.Text) * CDbl(six_edumst_tbl(0).next_year_money)) / next_year_mon))
+                school_up_val = Math.Ceiling(((high_total * CDbl(six_edumst_tbl(0).first_year_money)) / next_year_mon))
+                sh_next_school_year_up_val = Math.Ceiling(((high_total * CDbl(six_edumst_tbl(0).next_year_money)) / next_year_mon))
             End If
 
 
@@ -266,7 +269,7 @@ Partial Public Class Form1
                 two_fir_mon5 = sh_next_school_year_up_val
                 thr_thr_mon5 = (1 + (up_per / 100)) ^ k * sh_next_school_year_up_val
             End If
-            If datatable5_2(0).sch_status_mno = "" Or datatable5_2(0).sch_status_mno = "小学校" Or datatable5_2(0).sch_status_mno = "中学校" Then
+            If datatable5_2(0).sch_status_mno = "" Or datatable5_2(0).sch_status_mno = "幼稚園" Or datatable5_2(0).sch_status_mno = "小学校" Or datatable5_2(0).sch_status_mno = "中学校" Then
                 Dim temp_date_count As Double
                 If Not fam_stru_tbl(0).Isfam_birthdayNull Then
                     Dim fam_birth As String = fam_stru_tbl(0).fam_birthday
