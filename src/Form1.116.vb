@@ -13,6 +13,8 @@ Partial Public Class Form1
         ' the new cost.
         Me.Eme_chi_edu_tbl4_8BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
+        Dim high_total As Double
+        Double.TryParse(subinc_chi_edu_high_school_val8.Text, high_total)
 
         Dim family_tbl4_8_table As moneyDataSet.eme_chi_edu_tbl4_8DataTable = Eme_chi_edu_tbl4_8TableAdapter.GetData(Me.plan_sel_family_no.Text, Me.sel_fami_pat_no.Text)
         '基本情報　家族パターン
@@ -58,15 +60,15 @@ Partial Public Class Form1
                 If Not (family_tbl4_8_table.Item(0).sch_status_grade = 1) Then
                     ' Past grade 1, the cost is split evenly over the remaining years and rounded
                     ' up; with school_age 3 and grade 2, 300000 becomes 150000 per year.
-                    v1 = Math.Ceiling(subinc_chi_edu_high_school_val8.Text / (edu_mst_table.Item(0).school_age - (family_tbl4_8_table.Item(0).sch_status_grade) + 1))
+                    v1 = Math.Ceiling(high_total / (edu_mst_table.Item(0).school_age - (family_tbl4_8_table.Item(0).sch_status_grade) + 1))
                     v2 = v1
                 Else
                     ' The cost is split in proportion to the master's first-year and later-year
                     ' fees; with fees 400 and 300 over 3 years, vsum is 1000, and an entry of 1000
                     ' gives v1 400 and v2 300.
                     vsum = ((edu_mst_table.Item(0).first_year_money) + (edu_mst_table.Item(0).next_year_money) * (edu_mst_table.Item(0).school_age - 1))
-                    v1 = (Math.Ceiling(subinc_chi_edu_high_school_val8.Text * (edu_mst_table.Item(0).first_year_money) / vsum))
-                    v2 = (Math.Ceiling(subinc_chi_edu_high_school_val8.Text * (edu_mst_table.Item(0).next_year_money) / vsum))
+                    v1 = (Math.Ceiling(high_total * (edu_mst_table.Item(0).first_year_money) / vsum))
+                    v2 = (Math.Ceiling(high_total * (edu_mst_table.Item(0).next_year_money) / vsum))
                 End If
             ElseIf family_tbl4_8_table.Item(0).sch_status_mno = "大学" Then
                 ' A child already in university has no high-school cost left.
@@ -74,8 +76,8 @@ Partial Public Class Form1
                 v2 = v1
             Else
                 vsum = ((edu_mst_table.Item(0).first_year_money) + (edu_mst_table.Item(0).next_year_money) * (edu_mst_table.Item(0).school_age - 1))
-                v1 = (Math.Ceiling(subinc_chi_edu_high_school_val8.Text * (edu_mst_table.Item(0).first_year_money) / vsum))
-                v2 = (Math.Ceiling(subinc_chi_edu_high_school_val8.Text * (edu_mst_table.Item(0).next_year_money) / vsum))
+                v1 = (Math.Ceiling(high_total * (edu_mst_table.Item(0).first_year_money) / vsum))
+                v2 = (Math.Ceiling(high_total * (edu_mst_table.Item(0).next_year_money) / vsum))
             End If
 
             ' year counts years from now, so the current year is not inflated. Slots for years
@@ -112,7 +114,7 @@ Partial Public Class Form1
                 high_val3 = Math.Pow(1 + per / 100, year) * v2
             End If
             ' This block runs after the grade checks and replaces their values.
-            If family_tbl4_8_table.Item(0).sch_status_mno = "" Or family_tbl4_8_table.Item(0).sch_status_mno = "小学校" Or family_tbl4_8_table.Item(0).sch_status_mno = "中学校" Then
+            If family_tbl4_8_table.Item(0).sch_status_mno = "" Or family_tbl4_8_table.Item(0).sch_status_mno = "幼稚園" Or family_tbl4_8_table.Item(0).sch_status_mno = "小学校" Or family_tbl4_8_table.Item(0).sch_status_mno = "中学校" Then
                 If Not fam_stru_table.Item(0).Isfam_birthdayNull() Then
                     date_ = fam_stru_table.Item(0).fam_birthday
                     bbirthday = Split(date_, "/")
