@@ -17,6 +17,8 @@ Partial Public Class Form1
         ' amount just entered.
         Me.Eme_chi_edu_tbl4_2BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
+        Dim college_total As Double
+        Double.TryParse(subinc_chi_edu_college_school_val2.Text, college_total)
         ' Every lookup below reads row 0, so an empty result throws before anything is saved.
         Dim eme_chi_edu_tblDataTable = Me.Eme_chi_edu_tbl4_2TableAdapter.GetData(plan_sel_family_no.Text, sel_fami_pat_no.Text)
         Dim fam_pat_tblDataTable = Me.Fam_pat_tblTableAdapter.GetDataBy1(plan_sel_family_no.Text, sel_fami_pat_no.Text)
@@ -77,9 +79,8 @@ Partial Public Class Form1
                             ' Past the first year, the total is spread evenly over the years left
                             ' (school_age - grade + 1) and rounded up. Example: 2,000,000 with
                             ' school_age 4 and grade 3 gives 1,000,000 a year. A grade above
-                            ' school_age leaves both amounts at 0. The box text is converted
-                            ' implicitly, so non-numeric text throws.
-                            co_1 = Math.Ceiling(subinc_chi_edu_college_school_val2.Text / (edu_mstDataTable(0).school_age - eme_chi_edu_tblDataTable(0).sch_status_grade + 1))
+                            ' school_age leaves both amounts at 0.
+                            co_1 = Math.Ceiling(college_total / (edu_mstDataTable(0).school_age - eme_chi_edu_tblDataTable(0).sch_status_grade + 1))
                             co_2 = co_1
                         End If
                     Else
@@ -87,8 +88,8 @@ Partial Public Class Form1
                             ' With 仕送り, send_money is added to the weight of every year, first and
                             ' later.
                             sum = CType(edu_mstDataTable(0).first_year_money + edu_mstDataTable(0).send_money + (edu_mstDataTable(0).next_year_money + edu_mstDataTable(0).send_money) * (edu_mstDataTable(0).school_age - 1), Double)
-                            co_1 = Math.Ceiling(subinc_chi_edu_college_school_val2.Text * (edu_mstDataTable(0).first_year_money + edu_mstDataTable(0).send_money) / sum)
-                            co_2 = Math.Ceiling(subinc_chi_edu_college_school_val2.Text * (edu_mstDataTable(0).next_year_money + edu_mstDataTable(0).send_money) / sum)
+                            co_1 = Math.Ceiling(college_total * (edu_mstDataTable(0).first_year_money + edu_mstDataTable(0).send_money) / sum)
+                            co_2 = Math.Ceiling(college_total * (edu_mstDataTable(0).next_year_money + edu_mstDataTable(0).send_money) / sum)
                         Else
                             ' Otherwise the total is split by the master weights: first_year_money
                             ' for year 1 and next_year_money for each later year. Example: weights
@@ -97,19 +98,19 @@ Partial Public Class Form1
                             ' the total by up to one per year. A zero sum gives a non-finite
                             ' Double, which the Decimal conversion at the save cannot hold.
                             sum = CType(edu_mstDataTable(0).first_year_money + edu_mstDataTable(0).next_year_money * (edu_mstDataTable(0).school_age - 1), Double)
-                            co_1 = Math.Ceiling(subinc_chi_edu_college_school_val2.Text * edu_mstDataTable(0).first_year_money / sum)
-                            co_2 = Math.Ceiling(subinc_chi_edu_college_school_val2.Text * edu_mstDataTable(0).next_year_money / sum)
+                            co_1 = Math.Ceiling(college_total * edu_mstDataTable(0).first_year_money / sum)
+                            co_2 = Math.Ceiling(college_total * edu_mstDataTable(0).next_year_money / sum)
                         End If
                     End If
                 Else
                     If eme_chi_edu_tblDataTable(0).area_mno = "仕送り" Then
                         sum = CType(edu_mstDataTable(0).first_year_money + edu_mstDataTable(0).send_money + (edu_mstDataTable(0).next_year_money + edu_mstDataTable(0).send_money) * (edu_mstDataTable(0).school_age - 1), Double)
-                        co_1 = Math.Ceiling(subinc_chi_edu_college_school_val2.Text * (edu_mstDataTable(0).first_year_money + edu_mstDataTable(0).send_money) / sum)
-                        co_2 = Math.Ceiling(subinc_chi_edu_college_school_val2.Text * (edu_mstDataTable(0).next_year_money + edu_mstDataTable(0).send_money) / sum)
+                        co_1 = Math.Ceiling(college_total * (edu_mstDataTable(0).first_year_money + edu_mstDataTable(0).send_money) / sum)
+                        co_2 = Math.Ceiling(college_total * (edu_mstDataTable(0).next_year_money + edu_mstDataTable(0).send_money) / sum)
                     Else
                         sum = CType(edu_mstDataTable(0).first_year_money + edu_mstDataTable(0).next_year_money * (edu_mstDataTable(0).school_age - 1), Double)
-                        co_1 = Math.Ceiling(subinc_chi_edu_college_school_val2.Text * edu_mstDataTable(0).first_year_money / sum)
-                        co_2 = Math.Ceiling(subinc_chi_edu_college_school_val2.Text * edu_mstDataTable(0).next_year_money / sum)
+                        co_1 = Math.Ceiling(college_total * edu_mstDataTable(0).first_year_money / sum)
+                        co_2 = Math.Ceiling(college_total * edu_mstDataTable(0).next_year_money / sum)
                     End If
                 End If
             End If
@@ -283,7 +284,7 @@ Partial Public Class Form1
             ' This runs after the grade blocks and reassigns every slot they could have set. For a
             ' child not yet at university, the exponent starts at the years left until entry
             ' instead of 0.
-            If eme_chi_edu_tblDataTable(0).sch_status_mno = "" Or eme_chi_edu_tblDataTable(0).sch_status_mno = "小学校" Or eme_chi_edu_tblDataTable(0).sch_status_mno = "中学校" Or eme_chi_edu_tblDataTable(0).sch_status_mno = "高校" Then
+            If eme_chi_edu_tblDataTable(0).sch_status_mno = "" Or eme_chi_edu_tblDataTable(0).sch_status_mno = "幼稚園" Or eme_chi_edu_tblDataTable(0).sch_status_mno = "小学校" Or eme_chi_edu_tblDataTable(0).sch_status_mno = "中学校" Or eme_chi_edu_tblDataTable(0).sch_status_mno = "高校" Then
                 Dim year_age As Double
 
                 If Not fam_stru_tblDataTable(0).Isfam_birthdayNull Then
