@@ -9,6 +9,8 @@ Partial Public Class Form1
         ' into the text box.
         Me.Eme_chi_edu_tbl4_3BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
+        Dim college_total As Double
+        Double.TryParse(subinc_chi_edu_college_school_val3.Text, college_total)
 
 
         Dim dt1 As moneyDataSet.eme_chi_edu_tbl4_3DataTable
@@ -80,7 +82,7 @@ Partial Public Class Form1
                             ' Later-year entry: the amount is spread evenly over the years left,
                             ' including the current one, rounded up. Example: school_age 4, grade
                             ' 3, amount 1,000,001 gives 2 years of 500,001.
-                            kokuritu_fir_money = Math.Ceiling(CDbl(subinc_chi_edu_college_school_val3.Text) / (dt5(0).school_age - dt1.Item(0).sch_status_grade + 1))
+                            kokuritu_fir_money = Math.Ceiling(college_total / (dt5(0).school_age - dt1.Item(0).sch_status_grade + 1))
                             kokuritu_sec_money = kokuritu_fir_money
 
                         End If
@@ -96,13 +98,13 @@ Partial Public Class Form1
                             ' Each year's share is rounded up, so the yearly amounts can add up to
                             ' slightly more than the amount entered. If the master amounts sum to
                             ' zero, the double division gives NaN or infinity instead of an error.
-                            kokuritu_fir_money = Math.Ceiling(CDbl(subinc_chi_edu_college_school_val3.Text) * (dt5(0).first_year_money + dt5(0).send_money) / total_ir_money)
-                            kokuritu_sec_money = Math.Ceiling(CDbl(subinc_chi_edu_college_school_val3.Text) * (dt5(0).next_year_money + dt5(0).send_money) / total_ir_money)
+                            kokuritu_fir_money = Math.Ceiling(college_total * (dt5(0).first_year_money + dt5(0).send_money) / total_ir_money)
+                            kokuritu_sec_money = Math.Ceiling(college_total * (dt5(0).next_year_money + dt5(0).send_money) / total_ir_money)
                         Else
                             total_ir_money = dt5(0).first_year_money + (dt5(0).next_year_money) * (dt5(0).school_age - 1)
 
-                            kokuritu_fir_money = Math.Ceiling(CDbl(subinc_chi_edu_college_school_val3.Text) * dt5(0).first_year_money / total_ir_money)
-                            kokuritu_sec_money = Math.Ceiling(CDbl(subinc_chi_edu_college_school_val3.Text) * dt5(0).next_year_money / total_ir_money)
+                            kokuritu_fir_money = Math.Ceiling(college_total * dt5(0).first_year_money / total_ir_money)
+                            kokuritu_sec_money = Math.Ceiling(college_total * dt5(0).next_year_money / total_ir_money)
 
                         End If
                     End If
@@ -112,13 +114,13 @@ Partial Public Class Form1
                     If dt1.Item(0).area_mno = "仕送り" Then
                         total_ir_money = dt5(0).first_year_money + dt5(0).send_money + (dt5(0).next_year_money + dt5(0).send_money) * (dt5(0).school_age - 1)
 
-                        kokuritu_fir_money = Math.Ceiling(CDbl(subinc_chi_edu_college_school_val3.Text) * (dt5(0).first_year_money + dt5(0).send_money) / total_ir_money)
-                        kokuritu_sec_money = Math.Ceiling(CDbl(subinc_chi_edu_college_school_val3.Text) * (dt5(0).next_year_money + dt5(0).send_money) / total_ir_money)
+                        kokuritu_fir_money = Math.Ceiling(college_total * (dt5(0).first_year_money + dt5(0).send_money) / total_ir_money)
+                        kokuritu_sec_money = Math.Ceiling(college_total * (dt5(0).next_year_money + dt5(0).send_money) / total_ir_money)
                     Else
                         total_ir_money = dt5(0).first_year_money + (dt5(0).next_year_money) * (dt5(0).school_age - 1)
 
-                        kokuritu_fir_money = Math.Ceiling(CDbl(subinc_chi_edu_college_school_val3.Text) * dt5(0).first_year_money / total_ir_money)
-                        kokuritu_sec_money = Math.Ceiling(CDbl(subinc_chi_edu_college_school_val3.Text) * dt5(0).next_year_money / total_ir_money)
+                        kokuritu_fir_money = Math.Ceiling(college_total * dt5(0).first_year_money / total_ir_money)
+                        kokuritu_sec_money = Math.Ceiling(college_total * dt5(0).next_year_money / total_ir_money)
                     End If
                 End If
 
@@ -292,7 +294,7 @@ Partial Public Class Form1
             ' Runs after the grade blocks and reassigns the slots it reaches, so before university
             ' its values win. The inflation exponent starts at the number of years until entry,
             ' not at 0.
-            If dt1.Item(0).sch_status_mno = "" Or dt1.Item(0).sch_status_mno = "小学校" Or dt1.Item(0).sch_status_mno = "中学校" Or dt1.Item(0).sch_status_mno = "高校" Then
+            If dt1.Item(0).sch_status_mno = "" Or dt1.Item(0).sch_status_mno = "幼稚園" Or dt1.Item(0).sch_status_mno = "小学校" Or dt1.Item(0).sch_status_mno = "中学校" Or dt1.Item(0).sch_status_mno = "高校" Then
 
                 Dim down_fam_year As Double
                 If Not dt2(0).Isfam_birthdayNull Then
