@@ -10,6 +10,8 @@ Partial Public Class Form1
     Private Sub subinc_chi_edu_college_school_val5_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles subinc_chi_edu_college_school_val5.Validated
         Me.Eme_chi_edu_tbl4_5BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
+        Dim college_total As Double
+        Double.TryParse(subinc_chi_edu_college_school_val5.Text, college_total)
 
 
         Dim edu_mst As MONEY_BALANCE_PLANNING.moneyDataSet.edu_mstDataTable, edu_fname As String()
@@ -59,7 +61,7 @@ Partial Public Class Form1
                     If chiedu_tbl(0).sch_status_grade <> 1 Then
 
                         If edu_mst(0).school_age >= chiedu_tbl(0).sch_status_grade Then
-                            price_f = Math.Ceiling(subinc_chi_edu_college_school_val5.Text / (edu_mst(0).school_age - chiedu_tbl(0).sch_status_grade + 1))
+                            price_f = Math.Ceiling(college_total / (edu_mst(0).school_age - chiedu_tbl(0).sch_status_grade + 1))
                             price_s = price_f
                         End If
                     Else
@@ -71,27 +73,25 @@ Partial Public Class Form1
                             ' the first year and 1,000,000 for each later year. Rounding up can
                             ' make the years sum slightly above the entry.
                             chi_edu_ASUM = (edu_mst(0).first_year_money + edu_mst(0).send_money) + ((edu_mst(0).next_year_money + edu_mst(0).send_money) * (edu_mst(0).school_age - 1))
-                            ' The text box is converted to Double implicitly, so non-numeric text
-                            ' throws.
-                            price_f = Math.Ceiling(subinc_chi_edu_college_school_val5.Text * (edu_mst(0).first_year_money + edu_mst(0).send_money) / chi_edu_ASUM)
-                            price_s = Math.Ceiling(subinc_chi_edu_college_school_val5.Text * (edu_mst(0).next_year_money + edu_mst(0).send_money) / chi_edu_ASUM)
+                            price_f = Math.Ceiling(college_total * (edu_mst(0).first_year_money + edu_mst(0).send_money) / chi_edu_ASUM)
+                            price_s = Math.Ceiling(college_total * (edu_mst(0).next_year_money + edu_mst(0).send_money) / chi_edu_ASUM)
                         Else
                             ' Same proportional split, without send_money.
                             chi_edu_ASUM = edu_mst(0).first_year_money + (edu_mst(0).next_year_money * (edu_mst(0).school_age - 1))
-                            price_f = Math.Ceiling(subinc_chi_edu_college_school_val5.Text * edu_mst(0).first_year_money / chi_edu_ASUM)
-                            price_s = Math.Ceiling(subinc_chi_edu_college_school_val5.Text * edu_mst(0).next_year_money / chi_edu_ASUM)
+                            price_f = Math.Ceiling(college_total * edu_mst(0).first_year_money / chi_edu_ASUM)
+                            price_s = Math.Ceiling(college_total * edu_mst(0).next_year_money / chi_edu_ASUM)
                         End If
 
                     End If
                 Else
                     If chiedu_tbl(0).area_mno = "仕送り" Then
                         chi_edu_ASUM = (edu_mst(0).first_year_money + edu_mst(0).send_money) + ((edu_mst(0).next_year_money + edu_mst(0).send_money) * (edu_mst(0).school_age - 1))
-                        price_f = Math.Ceiling(subinc_chi_edu_college_school_val5.Text * (edu_mst(0).first_year_money + edu_mst(0).send_money) / chi_edu_ASUM)
-                        price_s = Math.Ceiling(subinc_chi_edu_college_school_val5.Text * (edu_mst(0).next_year_money + edu_mst(0).send_money) / chi_edu_ASUM)
+                        price_f = Math.Ceiling(college_total * (edu_mst(0).first_year_money + edu_mst(0).send_money) / chi_edu_ASUM)
+                        price_s = Math.Ceiling(college_total * (edu_mst(0).next_year_money + edu_mst(0).send_money) / chi_edu_ASUM)
                     Else
                         chi_edu_ASUM = edu_mst(0).first_year_money + (edu_mst(0).next_year_money * (edu_mst(0).school_age - 1))
-                        price_f = Math.Ceiling(subinc_chi_edu_college_school_val5.Text * edu_mst(0).first_year_money / chi_edu_ASUM)
-                        price_s = Math.Ceiling(subinc_chi_edu_college_school_val5.Text * edu_mst(0).next_year_money / chi_edu_ASUM)
+                        price_f = Math.Ceiling(college_total * edu_mst(0).first_year_money / chi_edu_ASUM)
+                        price_s = Math.Ceiling(college_total * edu_mst(0).next_year_money / chi_edu_ASUM)
                     End If
                 End If
             End If
@@ -251,7 +251,7 @@ Partial Public Class Form1
             End If
             ' For a child not yet at university, this overwrites the year slots set above, so
             ' compounding starts at the number of years left until entry rather than at zero.
-            If chiedu_tbl(0).sch_status_mno = "" Or chiedu_tbl(0).sch_status_mno = "小学校" Or chiedu_tbl(0).sch_status_mno = "中学校" Or chiedu_tbl(0).sch_status_mno = "高校" Then
+            If chiedu_tbl(0).sch_status_mno = "" Or chiedu_tbl(0).sch_status_mno = "幼稚園" Or chiedu_tbl(0).sch_status_mno = "小学校" Or chiedu_tbl(0).sch_status_mno = "中学校" Or chiedu_tbl(0).sch_status_mno = "高校" Then
                 Dim firstPeriodYear As Double, monthly__fam_next As String
                 ' Without a birthday the offset counts from zero, and only the base-date
                 ' adjustment applies.
