@@ -12,6 +12,8 @@ Partial Public Class Form1
         ' The rows below are then reread from the database.
         Me.Eme_chi_edu_tbl4_6BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
+        Dim college_total As Double
+        Double.TryParse(subinc_chi_edu_college_school_val6.Text, college_total)
         ' Every table read here is used through row 0, so an empty result throws instead of
         ' skipping the calculation.
         Dim dt3 As MoneyDataSet.eme_chi_edu_tbl4_6DataTable = Me.Eme_chi_edu_tbl4_6TableAdapter.GetData(plan_sel_family_no.Text, sel_fami_pat_no.Text)
@@ -70,7 +72,7 @@ Partial Public Class Form1
                             ' 1,000,000 becomes 500,000 each. Ceiling can push the yearly sum
                             ' above the total by up to 1 per year. If grade exceeds school_age,
                             ' both amounts stay 0.
-                            school_tuition_now1 = Math.Ceiling(subinc_chi_edu_college_school_val6.Text / (dt4(0).school_age - dt3(0).sch_status_grade + 1))
+                            school_tuition_now1 = Math.Ceiling(college_total / (dt4(0).school_age - dt3(0).sch_status_grade + 1))
                             school_tuition_now2 = school_tuition_now1
 
                         End If
@@ -84,14 +86,12 @@ Partial Public Class Form1
                             ' 8,200,000. A total of 4,100,000 then splits into 1,100,000 then
                             ' 1,000,000 a year.
                             whole_val = dt4(0).first_year_money + dt4(0).send_money + (dt4(0).next_year_money + dt4(0).send_money) * (dt4(0).school_age - 1)
-                            ' The Text is converted to a number at run time; empty or non-numeric
-                            ' input throws here.
-                            school_tuition_now1 = Math.Ceiling(subinc_chi_edu_college_school_val6.Text * (dt4(0).first_year_money + dt4(0).send_money) / whole_val)
-                            school_tuition_now2 = Math.Ceiling(subinc_chi_edu_college_school_val6.Text * (dt4(0).next_year_money + dt4(0).send_money) / whole_val)
+                            school_tuition_now1 = Math.Ceiling(college_total * (dt4(0).first_year_money + dt4(0).send_money) / whole_val)
+                            school_tuition_now2 = Math.Ceiling(college_total * (dt4(0).next_year_money + dt4(0).send_money) / whole_val)
                         Else
                             whole_val = dt4(0).first_year_money + dt4(0).next_year_money * (dt4(0).school_age - 1)
-                            school_tuition_now1 = Math.Ceiling(subinc_chi_edu_college_school_val6.Text * (dt4(0).first_year_money) / whole_val)
-                            school_tuition_now2 = Math.Ceiling(subinc_chi_edu_college_school_val6.Text * (dt4(0).next_year_money) / whole_val)
+                            school_tuition_now1 = Math.Ceiling(college_total * (dt4(0).first_year_money) / whole_val)
+                            school_tuition_now2 = Math.Ceiling(college_total * (dt4(0).next_year_money) / whole_val)
                         End If
 
                     End If
@@ -100,12 +100,12 @@ Partial Public Class Form1
                     '仕送りの計算
                     If dt3(0).area_mno = "仕送り" Then
                         whole_val = dt4(0).first_year_money + dt4(0).send_money + (dt4(0).next_year_money + dt4(0).send_money) * (dt4(0).school_age - 1)
-                        school_tuition_now1 = Math.Ceiling(subinc_chi_edu_college_school_val6.Text * (dt4(0).first_year_money + dt4(0).send_money) / whole_val)
-                        school_tuition_now2 = Math.Ceiling(subinc_chi_edu_college_school_val6.Text * (dt4(0).next_year_money + dt4(0).send_money) / whole_val)
+                        school_tuition_now1 = Math.Ceiling(college_total * (dt4(0).first_year_money + dt4(0).send_money) / whole_val)
+                        school_tuition_now2 = Math.Ceiling(college_total * (dt4(0).next_year_money + dt4(0).send_money) / whole_val)
                     Else
                         whole_val = dt4(0).first_year_money + dt4(0).next_year_money * (dt4(0).school_age - 1)
-                        school_tuition_now1 = Math.Ceiling(subinc_chi_edu_college_school_val6.Text * (dt4(0).first_year_money) / whole_val)
-                        school_tuition_now2 = Math.Ceiling(subinc_chi_edu_college_school_val6.Text * (dt4(0).next_year_money) / whole_val)
+                        school_tuition_now1 = Math.Ceiling(college_total * (dt4(0).first_year_money) / whole_val)
+                        school_tuition_now2 = Math.Ceiling(college_total * (dt4(0).next_year_money) / whole_val)
                     End If
 
                 End If
@@ -264,7 +264,7 @@ Partial Public Class Form1
             ' This block assigns every slot the grade blocks above can set, under the same
             ' school_age conditions, so for these statuses it overwrites them and restarts y from
             ' the child's age.
-            If dt3(0).sch_status_mno = "" Or dt3(0).sch_status_mno = "小学校" Or dt3(0).sch_status_mno = "中学校" Or dt3(0).sch_status_mno = "高校" Then
+            If dt3(0).sch_status_mno = "" Or dt3(0).sch_status_mno = "幼稚園" Or dt3(0).sch_status_mno = "小学校" Or dt3(0).sch_status_mno = "中学校" Or dt3(0).sch_status_mno = "高校" Then
                 Dim base_date As Double
                 ' With no birthday, base_date stays 0 (or -1), so the first university year is
                 ' discounted 19 or 20 years ahead.
