@@ -8,6 +8,8 @@ Partial Public Class Form1
         ' database, not from the bound row.
         Me.Eme_chi_edu_tbl4_7BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
+        Dim college_total As Double
+        Double.TryParse(subinc_chi_edu_college_school_val7.Text, college_total)
 
         ' CInt throws if either selection box does not hold a whole number, and Item(0) throws if
         ' no row matches.
@@ -80,7 +82,7 @@ Partial Public Class Form1
                             ' years left, counting the current one. Example: 4-year course, grade
                             ' 3, 1,000,001 entered gives 2 years of 500,001. If the grade is
                             ' beyond the course length, both values stay 0.
-                            uni_time_r = Math.Ceiling(CDbl(subinc_chi_edu_college_school_val7.Text) / (edu_day.Item(0).school_age - dvi.Item(0).sch_status_grade + 1))
+                            uni_time_r = Math.Ceiling(college_total / (edu_day.Item(0).school_age - dvi.Item(0).sch_status_grade + 1))
                             average_val = uni_time_r
                         End If
                     Else
@@ -93,23 +95,23 @@ Partial Public Class Form1
                             sum_mon_uni = edu_day.Item(0).first_year_money + edu_day.Item(0).send_money + (edu_day.Item(0).next_year_money + edu_day.Item(0).send_money) * (edu_day.Item(0).school_age - 1)
                             ' Math.Ceiling rounds each share up, so the yearly values can add up
                             ' to slightly more than the entered total.
-                            uni_time_r = Math.Ceiling(CDbl(subinc_chi_edu_college_school_val7.Text) * (edu_day.Item(0).first_year_money + edu_day.Item(0).send_money) / sum_mon_uni)
-                            average_val = Math.Ceiling(CDbl(subinc_chi_edu_college_school_val7.Text) * (edu_day.Item(0).next_year_money + edu_day.Item(0).send_money) / sum_mon_uni)
+                            uni_time_r = Math.Ceiling(college_total * (edu_day.Item(0).first_year_money + edu_day.Item(0).send_money) / sum_mon_uni)
+                            average_val = Math.Ceiling(college_total * (edu_day.Item(0).next_year_money + edu_day.Item(0).send_money) / sum_mon_uni)
                         Else
                             sum_mon_uni = edu_day.Item(0).first_year_money + edu_day.Item(0).next_year_money * (edu_day.Item(0).school_age - 1)
-                            uni_time_r = Math.Ceiling(CDbl(subinc_chi_edu_college_school_val7.Text) * edu_day.Item(0).first_year_money / sum_mon_uni)
-                            average_val = Math.Ceiling(CDbl(subinc_chi_edu_college_school_val7.Text) * edu_day.Item(0).next_year_money / sum_mon_uni)
+                            uni_time_r = Math.Ceiling(college_total * edu_day.Item(0).first_year_money / sum_mon_uni)
+                            average_val = Math.Ceiling(college_total * edu_day.Item(0).next_year_money / sum_mon_uni)
                         End If
                     End If
                 Else
                     If dvi.Item(0).area_mno = "仕送り" Then
                         sum_mon_uni = edu_day.Item(0).first_year_money + edu_day.Item(0).send_money + (edu_day.Item(0).next_year_money + edu_day.Item(0).send_money) * (edu_day.Item(0).school_age - 1)
-                        uni_time_r = Math.Ceiling(CDbl(subinc_chi_edu_college_school_val7.Text) * (edu_day.Item(0).first_year_money + edu_day.Item(0).send_money) / sum_mon_uni)
-                        average_val = Math.Ceiling(CDbl(subinc_chi_edu_college_school_val7.Text) * (edu_day.Item(0).next_year_money + edu_day.Item(0).send_money) / sum_mon_uni)
+                        uni_time_r = Math.Ceiling(college_total * (edu_day.Item(0).first_year_money + edu_day.Item(0).send_money) / sum_mon_uni)
+                        average_val = Math.Ceiling(college_total * (edu_day.Item(0).next_year_money + edu_day.Item(0).send_money) / sum_mon_uni)
                     Else
                         sum_mon_uni = edu_day.Item(0).first_year_money + edu_day.Item(0).next_year_money * (edu_day.Item(0).school_age - 1)
-                        uni_time_r = Math.Ceiling(CDbl(subinc_chi_edu_college_school_val7.Text) * edu_day.Item(0).first_year_money / sum_mon_uni)
-                        average_val = Math.Ceiling(CDbl(subinc_chi_edu_college_school_val7.Text) * edu_day.Item(0).next_year_money / sum_mon_uni)
+                        uni_time_r = Math.Ceiling(college_total * edu_day.Item(0).first_year_money / sum_mon_uni)
+                        average_val = Math.Ceiling(college_total * edu_day.Item(0).next_year_money / sum_mon_uni)
                     End If
                 End If
             End If
@@ -288,7 +290,7 @@ Partial Public Class Form1
             ' same course length, because for a child not yet at university sch_status_grade is
             ' the grade at the current school. Here the first university year starts at exponent
             ' until_uni_num instead of 0.
-            If dvi.Item(0).sch_status_mno = "" Or dvi.Item(0).sch_status_mno = "小学校" Or dvi.Item(0).sch_status_mno = "中学校" Or dvi.Item(0).sch_status_mno = "高校" Then
+            If dvi.Item(0).sch_status_mno = "" Or dvi.Item(0).sch_status_mno = "幼稚園" Or dvi.Item(0).sch_status_mno = "小学校" Or dvi.Item(0).sch_status_mno = "中学校" Or dvi.Item(0).sch_status_mno = "高校" Then
 
                 ' Without a birthday age_num stays 0 (or -1 after the base-date step), so the
                 ' increase is counted from 19 or 20 years ahead.
