@@ -6,6 +6,8 @@ Partial Public Class Form1
         ' entered.
         Me.Eme_chi_edu_tbl4_8BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
+        Dim college_total As Double
+        Double.TryParse(subinc_chi_edu_college_school_val8.Text, college_total)
         ' Each lookup here reads row (0), so every one of these tables must return at least one
         ' row for this family and pattern.
         Dim chi_edu_tbl4_8 As MoneyDataSet.eme_chi_edu_tbl4_8DataTable = Me.Eme_chi_edu_tbl4_8TableAdapter.GetData( _
@@ -47,7 +49,7 @@ Partial Public Class Form1
                 ' netx at 0.
                 If chi_edu_tbl4_8(0).sch_status_grade <> 1 Then
                     If chi_edu_status(0).school_age >= chi_edu_tbl4_8(0).sch_status_grade Then
-                        first = Math.Ceiling(CDbl(subinc_chi_edu_college_school_val8.Text) / Convert.ToDouble(chi_edu_status(0).school_age - chi_edu_tbl4_8(0).sch_status_grade + 1))
+                        first = Math.Ceiling(college_total / Convert.ToDouble(chi_edu_status(0).school_age - chi_edu_tbl4_8(0).sch_status_grade + 1))
                         netx = first
                     End If
                 Else
@@ -60,12 +62,12 @@ Partial Public Class Form1
                     If chi_edu_tbl4_8(0).area_mno = "仕送り" Then
                         tota_val = Convert.ToDouble(chi_edu_status(0).first_year_money + chi_edu_status(0).send_money + _
                                               (chi_edu_status(0).next_year_money + chi_edu_status(0).send_money) * (chi_edu_status(0).school_age - 1))
-                        first = Math.Ceiling(CDbl(subinc_chi_edu_college_school_val8.Text) * Convert.ToDouble(chi_edu_status(0).first_year_money + chi_edu_status(0).send_money) / tota_val)
-                        netx = Math.Ceiling(CDbl(subinc_chi_edu_college_school_val8.Text) * Convert.ToDouble(chi_edu_status(0).next_year_money + chi_edu_status(0).send_money) / tota_val)
+                        first = Math.Ceiling(college_total * Convert.ToDouble(chi_edu_status(0).first_year_money + chi_edu_status(0).send_money) / tota_val)
+                        netx = Math.Ceiling(college_total * Convert.ToDouble(chi_edu_status(0).next_year_money + chi_edu_status(0).send_money) / tota_val)
                     Else
                         tota_val = Convert.ToDouble(chi_edu_status(0).first_year_money + chi_edu_status(0).next_year_money * (chi_edu_status(0).school_age - 1))
-                        first = Math.Ceiling(CDbl(subinc_chi_edu_college_school_val8.Text) * Convert.ToDouble(chi_edu_status(0).first_year_money) / tota_val)
-                        netx = Math.Ceiling(CDbl(subinc_chi_edu_college_school_val8.Text) * Convert.ToDouble(chi_edu_status(0).next_year_money) / tota_val)
+                        first = Math.Ceiling(college_total * Convert.ToDouble(chi_edu_status(0).first_year_money) / tota_val)
+                        netx = Math.Ceiling(college_total * Convert.ToDouble(chi_edu_status(0).next_year_money) / tota_val)
                     End If
                 End If
             Else
@@ -74,12 +76,12 @@ Partial Public Class Form1
                 If chi_edu_tbl4_8(0).area_mno = "仕送り" Then
                     tota_val = Convert.ToDouble(chi_edu_status(0).first_year_money + chi_edu_status(0).send_money + _
                                             (chi_edu_status(0).next_year_money + chi_edu_status(0).send_money) * (chi_edu_status(0).school_age - 1))
-                    first = Math.Ceiling(CDbl(subinc_chi_edu_college_school_val8.Text) * Convert.ToDouble(chi_edu_status(0).first_year_money + chi_edu_status(0).send_money) / tota_val)
-                    netx = Math.Ceiling(CDbl(subinc_chi_edu_college_school_val8.Text) * Convert.ToDouble(chi_edu_status(0).next_year_money + chi_edu_status(0).send_money) / tota_val)
+                    first = Math.Ceiling(college_total * Convert.ToDouble(chi_edu_status(0).first_year_money + chi_edu_status(0).send_money) / tota_val)
+                    netx = Math.Ceiling(college_total * Convert.ToDouble(chi_edu_status(0).next_year_money + chi_edu_status(0).send_money) / tota_val)
                 Else
                     tota_val = Convert.ToDouble(chi_edu_status(0).first_year_money + chi_edu_status(0).next_year_money * (chi_edu_status(0).school_age - 1))
-                    first = Math.Ceiling(CDbl(subinc_chi_edu_college_school_val8.Text) * Convert.ToDouble(chi_edu_status(0).first_year_money) / tota_val)
-                    netx = Math.Ceiling(CDbl(subinc_chi_edu_college_school_val8.Text) * Convert.ToDouble(chi_edu_status(0).next_year_money) / tota_val)
+                    first = Math.Ceiling(college_total * Convert.ToDouble(chi_edu_status(0).first_year_money) / tota_val)
+                    netx = Math.Ceiling(college_total * Convert.ToDouble(chi_edu_status(0).next_year_money) / tota_val)
                 End If
             End If
 
@@ -252,7 +254,7 @@ Lineend:
             ' reads (month = 4 And day = 1) Or month < 4. A birth on or before April 1 moves the
             ' child one grade ahead; a base date on or before April 1 falls in the previous school
             ' year.
-            If chi_edu_tbl4_8(0).sch_status_mno = "" Or _
+            If chi_edu_tbl4_8(0).sch_status_mno = "" Or chi_edu_tbl4_8(0).sch_status_mno = "幼稚園" Or _
                     chi_edu_tbl4_8(0).sch_status_mno = "小学校" Or _
                     chi_edu_tbl4_8(0).sch_status_mno = "中学校" Or _
                     chi_edu_tbl4_8(0).sch_status_mno = "高校" Then
