@@ -12,6 +12,8 @@ Partial Public Class Form1
         '大学（新規)
         Me.Eme_chi_edu_tbl3_4BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
+        Dim college_total As Double
+        Double.TryParse(maininc_chi_edu_college_school_val4.Text, college_total)
 
         Dim eme_chi_edu_tbl3_4DT As moneyDataSet.eme_chi_edu_tbl3_4DataTable
         ' Every (0) below assumes the query returned a row. An empty result throws
@@ -68,9 +70,8 @@ Partial Public Class Form1
                             ' A student already past first year has the cost shared equally over
                             ' the years left, school_age - grade + 1. For example, school_age 4
                             ' and grade 2 give 3 years, so 3,000,000 becomes 1,000,000 a year. If
-                            ' grade exceeds school_age, both amounts stay 0. Non-numeric text
-                            ' throws InvalidCastException on conversion.
-                            val1 = Math.Ceiling(maininc_chi_edu_college_school_val4.Text / CDbl(edu_mstDT(0).school_age - eme_chi_edu_tbl3_4DT(0).sch_status_grade + 1))
+                            ' grade exceeds school_age, both amounts stay 0.
+                            val1 = Math.Ceiling(college_total / CDbl(edu_mstDT(0).school_age - eme_chi_edu_tbl3_4DT(0).sch_status_grade + 1))
                             val2 = val1
                         End If
 
@@ -83,12 +84,12 @@ Partial Public Class Form1
                             ' then gives val1 1,200,000 and val2 900,000. Math.Ceiling rounds up,
                             ' so the yearly amounts can add up to more than the entry.
                             val_sum = CDbl(edu_mstDT(0).first_year_money + edu_mstDT(0).send_money + (edu_mstDT(0).next_year_money + edu_mstDT(0).send_money) * (edu_mstDT(0).school_age - 1))
-                            val1 = Math.Ceiling(maininc_chi_edu_college_school_val4.Text * CDbl(edu_mstDT(0).first_year_money + edu_mstDT(0).send_money) / val_sum)
-                            val2 = Math.Ceiling(maininc_chi_edu_college_school_val4.Text * CDbl(edu_mstDT(0).next_year_money + edu_mstDT(0).send_money) / val_sum)
+                            val1 = Math.Ceiling(college_total * CDbl(edu_mstDT(0).first_year_money + edu_mstDT(0).send_money) / val_sum)
+                            val2 = Math.Ceiling(college_total * CDbl(edu_mstDT(0).next_year_money + edu_mstDT(0).send_money) / val_sum)
                         Else
                             val_sum = CDbl(edu_mstDT(0).first_year_money + edu_mstDT(0).next_year_money * (edu_mstDT(0).school_age - 1))
-                            val1 = Math.Ceiling(maininc_chi_edu_college_school_val4.Text * CDbl(edu_mstDT(0).first_year_money) / val_sum)
-                            val2 = Math.Ceiling(maininc_chi_edu_college_school_val4.Text * CDbl(edu_mstDT(0).next_year_money) / val_sum)
+                            val1 = Math.Ceiling(college_total * CDbl(edu_mstDT(0).first_year_money) / val_sum)
+                            val2 = Math.Ceiling(college_total * CDbl(edu_mstDT(0).next_year_money) / val_sum)
                         End If
 
                     End If
@@ -98,12 +99,12 @@ Partial Public Class Form1
                     ' first-year student.
                     If eme_chi_edu_tbl3_4DT(0).area_mno = "仕送り" Then
                         val_sum = CDbl(edu_mstDT(0).first_year_money + edu_mstDT(0).send_money + (edu_mstDT(0).next_year_money + edu_mstDT(0).send_money) * (edu_mstDT(0).school_age - 1))
-                        val1 = Math.Ceiling(maininc_chi_edu_college_school_val4.Text * CDbl(edu_mstDT(0).first_year_money + edu_mstDT(0).send_money) / val_sum)
-                        val2 = Math.Ceiling(maininc_chi_edu_college_school_val4.Text * CDbl(edu_mstDT(0).next_year_money + edu_mstDT(0).send_money) / val_sum)
+                        val1 = Math.Ceiling(college_total * CDbl(edu_mstDT(0).first_year_money + edu_mstDT(0).send_money) / val_sum)
+                        val2 = Math.Ceiling(college_total * CDbl(edu_mstDT(0).next_year_money + edu_mstDT(0).send_money) / val_sum)
                     Else
                         val_sum = CDbl(edu_mstDT(0).first_year_money + edu_mstDT(0).next_year_money * (edu_mstDT(0).school_age - 1))
-                        val1 = Math.Ceiling(maininc_chi_edu_college_school_val4.Text * CDbl(edu_mstDT(0).first_year_money) / val_sum)
-                        val2 = Math.Ceiling(maininc_chi_edu_college_school_val4.Text * CDbl(edu_mstDT(0).next_year_money) / val_sum)
+                        val1 = Math.Ceiling(college_total * CDbl(edu_mstDT(0).first_year_money) / val_sum)
+                        val2 = Math.Ceiling(college_total * CDbl(edu_mstDT(0).next_year_money) / val_sum)
                     End If
                 End If
 
@@ -289,7 +290,7 @@ Partial Public Class Form1
             ' The grade blocks above run for any status. For an empty or pre-university status,
             ' this block then overwrites every slot it reaches, with cal_no starting at the years
             ' left until university.
-            If eme_chi_edu_tbl3_4DT(0).sch_status_mno = "" Or eme_chi_edu_tbl3_4DT(0).sch_status_mno = "小学校" Or eme_chi_edu_tbl3_4DT(0).sch_status_mno = "中学校" Or eme_chi_edu_tbl3_4DT(0).sch_status_mno = "高校" Then
+            If eme_chi_edu_tbl3_4DT(0).sch_status_mno = "" Or eme_chi_edu_tbl3_4DT(0).sch_status_mno = "幼稚園" Or eme_chi_edu_tbl3_4DT(0).sch_status_mno = "小学校" Or eme_chi_edu_tbl3_4DT(0).sch_status_mno = "中学校" Or eme_chi_edu_tbl3_4DT(0).sch_status_mno = "高校" Then
                 Dim mon2 As Double
                 Dim val_sub As String()
                 If Not fam_stru_tblDT(0).Isfam_birthdayNull Then
