@@ -13,6 +13,8 @@ Partial Public Class Form1
 
         ' Saved before the rows are read back, so the reads below see the new amount.
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
+        Dim college_total As Double
+        Double.TryParse(maininc_chi_edu_college_school_val5.Text, college_total)
 
         Dim chi_edu2 As moneyDataSet.eme_chi_edu_tbl3_5DataTable
         ' Only row 0 is used, and the typed indexer throws if the query returns no rows. The same
@@ -62,7 +64,7 @@ Partial Public Class Form1
                             ' the years left, including the current one. For example, 4 years in
                             ' grade 3 gives 1000000 / 2 = 500000. If grade is above school_age,
                             ' both amounts stay 0.
-                            first_money = Math.Ceiling(CDbl(maininc_chi_edu_college_school_val5.Text) / Convert.ToDouble(edu_mst(0).school_age - chi_edu2(0).sch_status_grade + 1))
+                            first_money = Math.Ceiling(college_total / Convert.ToDouble(edu_mst(0).school_age - chi_edu2(0).sch_status_grade + 1))
                             next_money = first_money
                         End If
                     Else
@@ -74,14 +76,14 @@ Partial Public Class Form1
                             ' 4 years give sum 3400, so 3400000 splits into 1000000 and 800000.
                             ' Math.Ceiling rounds each year up, so the years can add to a little
                             ' more than the entered total.
-                            first_money = Math.Ceiling(CDbl(maininc_chi_edu_college_school_val5.Text) * Convert.ToDouble(edu_mst(0).first_year_money + edu_mst(0).send_money) / sum_money)
-                            next_money = Math.Ceiling(CDbl(maininc_chi_edu_college_school_val5.Text) * Convert.ToDouble(edu_mst(0).next_year_money + edu_mst(0).send_money) / sum_money)
+                            first_money = Math.Ceiling(college_total * Convert.ToDouble(edu_mst(0).first_year_money + edu_mst(0).send_money) / sum_money)
+                            next_money = Math.Ceiling(college_total * Convert.ToDouble(edu_mst(0).next_year_money + edu_mst(0).send_money) / sum_money)
                         Else
                             '自宅もしくは自宅外
                             sum_money = Convert.ToDouble(edu_mst(0).first_year_money + edu_mst(0).next_year_money * (edu_mst(0).school_age - 1))
                             ' This is the same ratio split as the 仕送り case, without send_money.
-                            first_money = Math.Ceiling(CDbl(maininc_chi_edu_college_school_val5.Text) * Convert.ToDouble(edu_mst(0).first_year_money) / sum_money)
-                            next_money = Math.Ceiling(CDbl(maininc_chi_edu_college_school_val5.Text) * Convert.ToDouble(edu_mst(0).next_year_money) / sum_money)
+                            first_money = Math.Ceiling(college_total * Convert.ToDouble(edu_mst(0).first_year_money) / sum_money)
+                            next_money = Math.Ceiling(college_total * Convert.ToDouble(edu_mst(0).next_year_money) / sum_money)
                         End If
                     End If
                 Else
@@ -89,13 +91,13 @@ Partial Public Class Form1
                     '大学以降の最初の就学費用
                     If chi_edu2(0).area_mno = "仕送り" Then
                         sum_money = Convert.ToDouble(edu_mst(0).first_year_money + edu_mst(0).send_money + (edu_mst(0).next_year_money + edu_mst(0).send_money) * (edu_mst(0).school_age - 1))
-                        first_money = Math.Ceiling(CDbl(maininc_chi_edu_college_school_val5.Text) * Convert.ToDouble(edu_mst(0).first_year_money + edu_mst(0).send_money) / sum_money)
-                        next_money = Math.Ceiling(CDbl(maininc_chi_edu_college_school_val5.Text) * Convert.ToDouble(edu_mst(0).next_year_money + edu_mst(0).send_money) / sum_money)
+                        first_money = Math.Ceiling(college_total * Convert.ToDouble(edu_mst(0).first_year_money + edu_mst(0).send_money) / sum_money)
+                        next_money = Math.Ceiling(college_total * Convert.ToDouble(edu_mst(0).next_year_money + edu_mst(0).send_money) / sum_money)
                     Else
                         '自宅もしくは自宅外
                         sum_money = Convert.ToDouble(edu_mst(0).first_year_money + edu_mst(0).next_year_money * (edu_mst(0).school_age - 1))
-                        first_money = Math.Ceiling(CDbl(maininc_chi_edu_college_school_val5.Text) * Convert.ToDouble(edu_mst(0).first_year_money) / sum_money)
-                        next_money = Math.Ceiling(CDbl(maininc_chi_edu_college_school_val5.Text) * Convert.ToDouble(edu_mst(0).next_year_money) / sum_money)
+                        first_money = Math.Ceiling(college_total * Convert.ToDouble(edu_mst(0).first_year_money) / sum_money)
+                        next_money = Math.Ceiling(college_total * Convert.ToDouble(edu_mst(0).next_year_money) / sum_money)
                     End If
                 End If
             End If
@@ -226,7 +228,7 @@ Partial Public Class Form1
 
             ' For a child not yet at university, this block sets every slot that the grade blocks
             ' above could set, using the same school_age limits, so their values are replaced.
-            If chi_edu2(0).sch_status_mno = "" Or chi_edu2(0).sch_status_mno = "小学校" Or _
+            If chi_edu2(0).sch_status_mno = "" Or chi_edu2(0).sch_status_mno = "幼稚園" Or chi_edu2(0).sch_status_mno = "小学校" Or _
                 chi_edu2(0).sch_status_mno = "中学校" Or chi_edu2(0).sch_status_mno = "高校" Then
                 Dim age As Double
                 If fs_tbl(0).Isfam_birthdayNull = False Then
