@@ -16,6 +16,8 @@ Partial Public Class Form1
     Private Sub maininc_chi_edu_college_school_val6_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles maininc_chi_edu_college_school_val6.Validated
         Eme_chi_edu_tbl3_6BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
+        Dim college_total As Double
+        Double.TryParse(maininc_chi_edu_college_school_val6.Text, college_total)
         Dim eme_chi_edu_tbl3_6DataTable As moneyDataSet.eme_chi_edu_tbl3_6DataTable
         ' Every table read below uses row (0) without a count check, so an empty result throws
         ' IndexOutOfRangeException.
@@ -87,7 +89,7 @@ Partial Public Class Form1
                             ' remaining years. With a total of 3,000,000, school_age 4 and grade
                             ' 2, that is 3 years, so each year is 1,000,000. If the grade exceeds
                             ' school_age, both amounts stay 0.
-                            school_val1 = Math.Ceiling((maininc_chi_edu_college_school_val6.Text) / (edu_mstDataTable(0).school_age - eme_chi_edu_tbl3_6DataTable(0).sch_status_grade + 1))
+                            school_val1 = Math.Ceiling((college_total) / (edu_mstDataTable(0).school_age - eme_chi_edu_tbl3_6DataTable(0).sch_status_grade + 1))
                             school_val = school_val1
                         End If
                     Else
@@ -96,8 +98,8 @@ Partial Public Class Form1
                             ' proportion to the table's first-year and later-year costs. With
                             ' "仕送り", send_money is added to every year.
                             year_sub1 = edu_mstDataTable(0).first_year_money + edu_mstDataTable(0).send_money + (edu_mstDataTable(0).next_year_money + edu_mstDataTable(0).send_money) * (edu_mstDataTable(0).school_age - 1)
-                            school_val1 = Math.Ceiling((maininc_chi_edu_college_school_val6.Text) * (edu_mstDataTable(0).first_year_money + edu_mstDataTable(0).send_money) / year_sub1)
-                            school_val = Math.Ceiling((maininc_chi_edu_college_school_val6.Text) * (edu_mstDataTable(0).next_year_money + edu_mstDataTable(0).send_money) / year_sub1)
+                            school_val1 = Math.Ceiling((college_total) * (edu_mstDataTable(0).first_year_money + edu_mstDataTable(0).send_money) / year_sub1)
+                            school_val = Math.Ceiling((college_total) * (edu_mstDataTable(0).next_year_money + edu_mstDataTable(0).send_money) / year_sub1)
                         Else
                             year_sub1 = edu_mstDataTable(0).first_year_money + edu_mstDataTable(0).next_year_money * (edu_mstDataTable(0).school_age - 1)
                             ' With first 1,200,000, next 900,000 and school_age 4, year_sub1 is
@@ -105,19 +107,19 @@ Partial Public Class Form1
                             ' and 923,077 for each later year. Because of Ceiling, the sum can
                             ' exceed the total. If year_sub1 is 0, the Double division gives
                             ' Infinity or NaN rather than throwing.
-                            school_val1 = Math.Ceiling((maininc_chi_edu_college_school_val6.Text) * (edu_mstDataTable(0).first_year_money) / year_sub1)
-                            school_val = Math.Ceiling((maininc_chi_edu_college_school_val6.Text) * (edu_mstDataTable(0).next_year_money) / year_sub1)
+                            school_val1 = Math.Ceiling((college_total) * (edu_mstDataTable(0).first_year_money) / year_sub1)
+                            school_val = Math.Ceiling((college_total) * (edu_mstDataTable(0).next_year_money) / year_sub1)
                         End If
                     End If
                 Else
                     If eme_chi_edu_tbl3_6DataTable(0).area_mno = "仕送り" Then
                         year_sub1 = edu_mstDataTable(0).first_year_money + edu_mstDataTable(0).send_money + (edu_mstDataTable(0).next_year_money + edu_mstDataTable(0).send_money) * (edu_mstDataTable(0).school_age - 1)
-                        school_val1 = Math.Ceiling((maininc_chi_edu_college_school_val6.Text) * (edu_mstDataTable(0).first_year_money + edu_mstDataTable(0).send_money) / year_sub1)
-                        school_val = Math.Ceiling((maininc_chi_edu_college_school_val6.Text) * (edu_mstDataTable(0).next_year_money + edu_mstDataTable(0).send_money) / year_sub1)
+                        school_val1 = Math.Ceiling((college_total) * (edu_mstDataTable(0).first_year_money + edu_mstDataTable(0).send_money) / year_sub1)
+                        school_val = Math.Ceiling((college_total) * (edu_mstDataTable(0).next_year_money + edu_mstDataTable(0).send_money) / year_sub1)
                     Else
                         year_sub1 = edu_mstDataTable(0).first_year_money + edu_mstDataTable(0).next_year_money * (edu_mstDataTable(0).school_age - 1)
-                        school_val1 = Math.Ceiling((maininc_chi_edu_college_school_val6.Text) * (edu_mstDataTable(0).first_year_money) / year_sub1)
-                        school_val = Math.Ceiling((maininc_chi_edu_college_school_val6.Text) * (edu_mstDataTable(0).next_year_money) / year_sub1)
+                        school_val1 = Math.Ceiling((college_total) * (edu_mstDataTable(0).first_year_money) / year_sub1)
+                        school_val = Math.Ceiling((college_total) * (edu_mstDataTable(0).next_year_money) / year_sub1)
                     End If
                 End If
             End If
@@ -275,7 +277,7 @@ Partial Public Class Form1
             End If
             ' Before university, this block also runs after any grade block above and overwrites
             ' the slots that block set.
-            If eme_chi_edu_tbl3_6DataTable(0).sch_status_mno = "" Or eme_chi_edu_tbl3_6DataTable(0).sch_status_mno = "小学校" Or eme_chi_edu_tbl3_6DataTable(0).sch_status_mno = "中学校" Or eme_chi_edu_tbl3_6DataTable(0).sch_status_mno = "高校" Then
+            If eme_chi_edu_tbl3_6DataTable(0).sch_status_mno = "" Or eme_chi_edu_tbl3_6DataTable(0).sch_status_mno = "幼稚園" Or eme_chi_edu_tbl3_6DataTable(0).sch_status_mno = "小学校" Or eme_chi_edu_tbl3_6DataTable(0).sch_status_mno = "中学校" Or eme_chi_edu_tbl3_6DataTable(0).sch_status_mno = "高校" Then
                 ' ki_hazime_year1 is the child's age counted by school years starting in April.
                 ' Birthdays up to and including April 1 join the earlier cohort (+1), and a base
                 ' date up to April 1 counts as the previous school year (-1).
