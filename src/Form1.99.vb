@@ -22,6 +22,8 @@ Partial Public Class Form1
         '追加　20111202
         Me.Eme_chi_edu_tbl3_7BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
+        Dim college_total As Double
+        Double.TryParse(maininc_chi_edu_college_school_val7.Text, college_total)
         ' Each lookup takes row 0 without checking the count, so each must return at least one row
         ' for the selected family and pattern, or an IndexOutOfRangeException is thrown.
         Dim Eme_chi_edu_tbl3_7DataTable1 As moneyDataSet.eme_chi_edu_tbl3_7DataTable = Eme_chi_edu_tbl3_7TableAdapter.GetData(plan_sel_family_no.Text, sel_fami_pat_no.Text)
@@ -79,7 +81,7 @@ Partial Public Class Form1
                             ' Mid-course, the entry covers only the years left and is split
                             ' evenly. Example: school_age 4, grade 3 and 1,000,000 give 500,000 a
                             ' year. If the grade is above school_age, both values stay 0.
-                            up_val1 = Math.Ceiling((maininc_chi_edu_college_school_val7.Text) / ((edu_mstDataTable1(0).school_age - Eme_chi_edu_tbl3_7DataTable1(0).sch_status_grade) + 1))
+                            up_val1 = Math.Ceiling((college_total) / ((edu_mstDataTable1(0).school_age - Eme_chi_edu_tbl3_7DataTable1(0).sch_status_grade) + 1))
                             up_val2 = up_val1
                         End If
                     Else
@@ -90,17 +92,16 @@ Partial Public Class Form1
                             ' 200.
                             val_right_second = (edu_mstDataTable1(0).first_year_money + edu_mstDataTable1(0).send_money) + ((edu_mstDataTable1(0).next_year_money + edu_mstDataTable1(0).send_money) * (edu_mstDataTable1(0).school_age - 1))
                             ' Math.Ceiling rounds each year up, so the yearly figures can add up
-                            ' to slightly more than the entry. The text is converted implicitly,
-                            ' and empty or non-numeric text throws InvalidCastException.
-                            up_val1 = Math.Ceiling(maininc_chi_edu_college_school_val7.Text * CDbl(edu_mstDataTable1(0).first_year_money + edu_mstDataTable1(0).send_money) / val_right_second)
-                            up_val2 = Math.Ceiling(maininc_chi_edu_college_school_val7.Text * CDbl(edu_mstDataTable1(0).next_year_money + edu_mstDataTable1(0).send_money) / val_right_second)
+                            ' to slightly more than the entry.
+                            up_val1 = Math.Ceiling(college_total * CDbl(edu_mstDataTable1(0).first_year_money + edu_mstDataTable1(0).send_money) / val_right_second)
+                            up_val2 = Math.Ceiling(college_total * CDbl(edu_mstDataTable1(0).next_year_money + edu_mstDataTable1(0).send_money) / val_right_second)
                         Else
                             ' Without an allowance the entry is split in the ratio
                             ' first_year_money : next_year_money. Example: first 100, next 80,
                             ' school_age 4 gives 340; an entry of 680 gives 200 and 160.
                             val_right_second = edu_mstDataTable1(0).first_year_money + (edu_mstDataTable1(0).next_year_money * (edu_mstDataTable1(0).school_age - 1))
-                            up_val1 = Math.Ceiling(maininc_chi_edu_college_school_val7.Text * CDbl(edu_mstDataTable1(0).first_year_money) / val_right_second)
-                            up_val2 = Math.Ceiling(maininc_chi_edu_college_school_val7.Text * CDbl(edu_mstDataTable1(0).next_year_money) / val_right_second)
+                            up_val1 = Math.Ceiling(college_total * CDbl(edu_mstDataTable1(0).first_year_money) / val_right_second)
+                            up_val2 = Math.Ceiling(college_total * CDbl(edu_mstDataTable1(0).next_year_money) / val_right_second)
                         End If
 
 
@@ -110,12 +111,12 @@ Partial Public Class Form1
 
                     If Eme_chi_edu_tbl3_7DataTable1(0).area_mno = "仕送り" Then
                         val_right_second = (edu_mstDataTable1(0).first_year_money + edu_mstDataTable1(0).send_money) + ((edu_mstDataTable1(0).next_year_money + edu_mstDataTable1(0).send_money) * (edu_mstDataTable1(0).school_age - 1))
-                        up_val1 = Math.Ceiling(maininc_chi_edu_college_school_val7.Text * CDbl(edu_mstDataTable1(0).first_year_money + edu_mstDataTable1(0).send_money) / val_right_second)
-                        up_val2 = Math.Ceiling(maininc_chi_edu_college_school_val7.Text * CDbl(edu_mstDataTable1(0).next_year_money + edu_mstDataTable1(0).send_money) / val_right_second)
+                        up_val1 = Math.Ceiling(college_total * CDbl(edu_mstDataTable1(0).first_year_money + edu_mstDataTable1(0).send_money) / val_right_second)
+                        up_val2 = Math.Ceiling(college_total * CDbl(edu_mstDataTable1(0).next_year_money + edu_mstDataTable1(0).send_money) / val_right_second)
                     Else
                         val_right_second = edu_mstDataTable1(0).first_year_money + (edu_mstDataTable1(0).next_year_money * (edu_mstDataTable1(0).school_age - 1))
-                        up_val1 = Math.Ceiling(maininc_chi_edu_college_school_val7.Text * CDbl(edu_mstDataTable1(0).first_year_money) / val_right_second)
-                        up_val2 = Math.Ceiling(maininc_chi_edu_college_school_val7.Text * CDbl(edu_mstDataTable1(0).next_year_money) / val_right_second)
+                        up_val1 = Math.Ceiling(college_total * CDbl(edu_mstDataTable1(0).first_year_money) / val_right_second)
+                        up_val2 = Math.Ceiling(college_total * CDbl(edu_mstDataTable1(0).next_year_money) / val_right_second)
                     End If
                 End If
             End If
@@ -271,7 +272,7 @@ Partial Public Class Form1
             End If
             ' This block runs after the grade blocks and overwrites every slot they set, whatever
             ' the grade. An empty status is treated like one not yet at university.
-            If Eme_chi_edu_tbl3_7DataTable1(0).sch_status_mno = "" Or Eme_chi_edu_tbl3_7DataTable1(0).sch_status_mno = "小学校" Or Eme_chi_edu_tbl3_7DataTable1(0).sch_status_mno = "中学校" Or Eme_chi_edu_tbl3_7DataTable1(0).sch_status_mno = "高校" Then
+            If Eme_chi_edu_tbl3_7DataTable1(0).sch_status_mno = "" Or Eme_chi_edu_tbl3_7DataTable1(0).sch_status_mno = "幼稚園" Or Eme_chi_edu_tbl3_7DataTable1(0).sch_status_mno = "小学校" Or Eme_chi_edu_tbl3_7DataTable1(0).sch_status_mno = "中学校" Or Eme_chi_edu_tbl3_7DataTable1(0).sch_status_mno = "高校" Then
                 Dim cn_yr, cn_mn, cn_dy As Double
                 ' With no birthday cn_yr stays 0 here, so the first university year is inflated 19
                 ' times, or 20 after the April adjustment below.
