@@ -5,6 +5,8 @@ Partial Public Class Form1
 
         Me.Child_edu_tbl1BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
+        Dim ele_total As Double
+        Double.TryParse(chi_edu_ele_school_val1.Text, ele_total)
 
         Dim child_edu_tbl1 As moneyDataSet.child_edu_tbl1DataTable
 
@@ -37,12 +39,12 @@ Partial Public Class Form1
         If edu_mst.Rows.Count > 0 Then
             If child_edu_tbl1(0).sch_status_mno = "小学校" Then
                 If child_edu_tbl1(0).sch_status_grade <> 1 Then
-                    ele_val = Math.Ceiling(Me.chi_edu_ele_school_val1.Text / (edu_mst(0).school_age - child_edu_tbl1(0).sch_status_grade + 1))
+                    ele_val = Math.Ceiling(ele_total / (edu_mst(0).school_age - child_edu_tbl1(0).sch_status_grade + 1))
                     ele_val_1 = ele_val
                 Else
                     round_ele = CDbl(edu_mst(0).first_year_money + edu_mst(0).next_year_money * (edu_mst(0).school_age - 1))
-                    ele_val = Math.Ceiling(Me.chi_edu_ele_school_val1.Text * edu_mst(0).first_year_money / round_ele)
-                    ele_val_1 = Math.Ceiling(Me.chi_edu_ele_school_val1.Text * edu_mst(0).next_year_money / round_ele)
+                    ele_val = Math.Ceiling(ele_total * edu_mst(0).first_year_money / round_ele)
+                    ele_val_1 = Math.Ceiling(ele_total * edu_mst(0).next_year_money / round_ele)
                 End If
 
             ElseIf child_edu_tbl1(0).sch_status_mno = "大学" Or child_edu_tbl1(0).sch_status_mno = "高校" Or child_edu_tbl1(0).sch_status_mno = "中学校" Then
@@ -50,8 +52,8 @@ Partial Public Class Form1
                 ele_val_1 = ele_val
             Else
                 round_ele = CDbl(edu_mst(0).first_year_money + edu_mst(0).next_year_money * (edu_mst(0).school_age - 1))
-                ele_val = Math.Ceiling(Me.chi_edu_ele_school_val1.Text * edu_mst(0).first_year_money / round_ele)
-                ele_val_1 = Math.Ceiling(Me.chi_edu_ele_school_val1.Text * edu_mst(0).next_year_money / round_ele)
+                ele_val = Math.Ceiling(ele_total * edu_mst(0).first_year_money / round_ele)
+                ele_val_1 = Math.Ceiling(ele_total * edu_mst(0).next_year_money / round_ele)
             End If
 
             Dim m As Double = 0
@@ -181,7 +183,7 @@ Partial Public Class Form1
                 ele6_upval = (1 + g / 100) ^ m * ele_val_1
             End If
 
-            If child_edu_tbl1(0).sch_status_mno = "" Then
+            If child_edu_tbl1(0).sch_status_mno = "" Or child_edu_tbl1(0).sch_status_mno = "幼稚園" Then
                 Dim nenmei As Double
                 If fam_stru_tbl(0).Isfam_birthdayNull() = False Then
 
@@ -256,6 +258,8 @@ Partial Public Class Form1
         Me.Child_edu_tbl1BindingSource.EndEdit()
         'TableAdapterManagerのUpdateAllメソッドを呼び出してデータベースを更新します
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
+        Dim mid_total As Double
+        Double.TryParse(chi_edu_mid_school_val1.Text, mid_total)
         Dim child_edu_tbl1_DataTable As moneyDataSet.child_edu_tbl1DataTable
         child_edu_tbl1_DataTable = CType(Me.Child_edu_tbl1TableAdapter.GetData(CType(plan_sel_family_no.Text, Integer), CType(sel_fami_pat_no.Text, Integer)), moneyDataSet.child_edu_tbl1DataTable)
         Dim fam_pat_tblDataTable As moneyDataSet.fam_pat_tblDataTable
@@ -279,20 +283,20 @@ Partial Public Class Form1
         If edu_mst_DataTable.Rows.Count > 0 Then
             If child_edu_tbl1_DataTable(0).sch_status_mno = "中学校" Then
                 If child_edu_tbl1_DataTable(0).sch_status_grade <> 1 Then
-                    first_year_money_ju = Math.Ceiling(CType(chi_edu_mid_school_val1.Text, Double) / Convert.ToDouble(edu_mst_DataTable(0).school_age - child_edu_tbl1_DataTable(0).sch_status_grade + 1))
+                    first_year_money_ju = Math.Ceiling(mid_total / Convert.ToDouble(edu_mst_DataTable(0).school_age - child_edu_tbl1_DataTable(0).sch_status_grade + 1))
                     next_year_money_ju = first_year_money_ju
                 Else
                     year_money_goukei = Convert.ToDouble(edu_mst_DataTable(0).first_year_money + edu_mst_DataTable(0).next_year_money * (edu_mst_DataTable(0).school_age - 1))
-                    first_year_money_ju = Math.Ceiling(CType(chi_edu_mid_school_val1.Text, Double) * Convert.ToDouble(edu_mst_DataTable(0).first_year_money) / year_money_goukei)
-                    next_year_money_ju = Math.Ceiling(CType(chi_edu_mid_school_val1.Text, Double) * Convert.ToDouble(edu_mst_DataTable(0).next_year_money) / year_money_goukei)
+                    first_year_money_ju = Math.Ceiling(mid_total * Convert.ToDouble(edu_mst_DataTable(0).first_year_money) / year_money_goukei)
+                    next_year_money_ju = Math.Ceiling(mid_total * Convert.ToDouble(edu_mst_DataTable(0).next_year_money) / year_money_goukei)
                 End If
             ElseIf child_edu_tbl1_DataTable(0).sch_status_mno = "大学" Or child_edu_tbl1_DataTable(0).sch_status_mno = "高校" Then
                 first_year_money_ju = 0
                 next_year_money_ju = first_year_money_ju
             Else
                 year_money_goukei = Convert.ToDouble(edu_mst_DataTable(0).first_year_money + edu_mst_DataTable(0).next_year_money * (edu_mst_DataTable(0).school_age - 1))
-                first_year_money_ju = Math.Ceiling(CType(chi_edu_mid_school_val1.Text, Double) * Convert.ToDouble(edu_mst_DataTable(0).first_year_money) / year_money_goukei)
-                next_year_money_ju = Math.Ceiling(CType(chi_edu_mid_school_val1.Text, Double) * Convert.ToDouble(edu_mst_DataTable(0).next_year_money) / year_money_goukei)
+                first_year_money_ju = Math.Ceiling(mid_total * Convert.ToDouble(edu_mst_DataTable(0).first_year_money) / year_money_goukei)
+                next_year_money_ju = Math.Ceiling(mid_total * Convert.ToDouble(edu_mst_DataTable(0).next_year_money) / year_money_goukei)
             End If
             Dim ban_tmp As Double = 0
             If child_edu_tbl1_DataTable(0).sch_status_grade = 3 Then
@@ -325,7 +329,7 @@ Partial Public Class Form1
                 mid3_val = next_year_money_ju
                 mid3_upval = Math.Pow(Convert.ToDouble(1 + education_up_per / 100), ban_tmp) * next_year_money_ju
             End If
-            If child_edu_tbl1_DataTable(0).sch_status_mno = "" Or child_edu_tbl1_DataTable(0).sch_status_mno = "小学校" Then
+            If child_edu_tbl1_DataTable(0).sch_status_mno = "" Or child_edu_tbl1_DataTable(0).sch_status_mno = "幼稚園" Or child_edu_tbl1_DataTable(0).sch_status_mno = "小学校" Then
                 Dim gap_month As Double
                 If fam_stru_tblDataTable(0).Isfam_birthdayNull = False Then
                     Dim fam_birthday As String = fam_stru_tblDataTable(0).fam_birthday '1971/9/19
@@ -378,6 +382,8 @@ Partial Public Class Form1
     Private Sub chi_edu_college_school_val8_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles chi_edu_college_school_val8.Validated
         Me.Child_edu_tbl8BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
+        Dim college_total As Double
+        Double.TryParse(chi_edu_college_school_val8.Text, college_total)
         Dim f_chkCoNoDt As moneyDataSet.child_edu_tbl8DataTable
         f_chkCoNoDt = Me.Child_edu_tbl8TableAdapter.GetData(CInt(Me.plan_sel_family_no.Text), CInt(Me.sel_fami_pat_no.Text))
         Dim base_date_Dt As moneyDataSet.fam_pat_tblDataTable
@@ -413,31 +419,31 @@ Partial Public Class Form1
                 If f_chkCoNoDt.Item(0).sch_status_mno = "大学" Then
                     If f_chkCoNoDt.Item(0).sch_status_grade <> 1 Then
                         If MstSDt.Item(0).school_age >= f_chkCoNoDt.Item(0).sch_status_grade Then
-                            thisMoney = Math.Ceiling(CDbl(Me.chi_edu_college_school_val8.Text) / (MstSDt.Item(0).school_age - f_chkCoNoDt.Item(0).sch_status_grade + 1))
+                            thisMoney = Math.Ceiling(college_total / (MstSDt.Item(0).school_age - f_chkCoNoDt.Item(0).sch_status_grade + 1))
                             nextMoney = thisMoney
                         End If
                     Else
 
                         If f_chkCoNoDt.Item(0).area_mno = "仕送り" Then
                             divmoney = MstSDt.Item(0).first_year_money + MstSDt.Item(0).send_money + (MstSDt.Item(0).next_year_money + MstSDt.Item(0).send_money) * (MstSDt.Item(0).school_age - 1)
-                            thisMoney = Math.Ceiling(CDbl(Me.chi_edu_college_school_val8.Text) * (MstSDt.Item(0).first_year_money + MstSDt.Item(0).send_money) / divmoney)
-                            nextMoney = Math.Ceiling(CDbl(Me.chi_edu_college_school_val8.Text) * (MstSDt.Item(0).next_year_money + MstSDt.Item(0).send_money) / divmoney)
+                            thisMoney = Math.Ceiling(college_total * (MstSDt.Item(0).first_year_money + MstSDt.Item(0).send_money) / divmoney)
+                            nextMoney = Math.Ceiling(college_total * (MstSDt.Item(0).next_year_money + MstSDt.Item(0).send_money) / divmoney)
                         Else
                             divmoney = MstSDt.Item(0).first_year_money + MstSDt.Item(0).next_year_money * (MstSDt.Item(0).school_age - 1)
-                            thisMoney = Math.Ceiling(CDbl(Me.chi_edu_college_school_val8.Text) * (MstSDt.Item(0).first_year_money) / divmoney)
-                            nextMoney = Math.Ceiling(CDbl(Me.chi_edu_college_school_val8.Text) * (MstSDt.Item(0).next_year_money) / divmoney)
+                            thisMoney = Math.Ceiling(college_total * (MstSDt.Item(0).first_year_money) / divmoney)
+                            nextMoney = Math.Ceiling(college_total * (MstSDt.Item(0).next_year_money) / divmoney)
                         End If
 
                     End If
                 Else
                     If f_chkCoNoDt.Item(0).area_mno = "仕送り" Then
                         divmoney = MstSDt.Item(0).first_year_money + MstSDt.Item(0).send_money + (MstSDt.Item(0).next_year_money + MstSDt.Item(0).send_money) * (MstSDt.Item(0).school_age - 1)
-                        thisMoney = Math.Ceiling(CDbl(Me.chi_edu_college_school_val8.Text) * (MstSDt.Item(0).first_year_money + MstSDt.Item(0).send_money) / divmoney)
-                        nextMoney = Math.Ceiling(CDbl(Me.chi_edu_college_school_val8.Text) * (MstSDt.Item(0).next_year_money + MstSDt.Item(0).send_money) / divmoney)
+                        thisMoney = Math.Ceiling(college_total * (MstSDt.Item(0).first_year_money + MstSDt.Item(0).send_money) / divmoney)
+                        nextMoney = Math.Ceiling(college_total * (MstSDt.Item(0).next_year_money + MstSDt.Item(0).send_money) / divmoney)
                     Else
                         divmoney = MstSDt.Item(0).first_year_money + MstSDt.Item(0).next_year_money * (MstSDt.Item(0).school_age - 1)
-                        thisMoney = Math.Ceiling(CDbl(Me.chi_edu_college_school_val8.Text) * (MstSDt.Item(0).first_year_money) / divmoney)
-                        nextMoney = Math.Ceiling(CDbl(Me.chi_edu_college_school_val8.Text) * (MstSDt.Item(0).next_year_money) / divmoney)
+                        thisMoney = Math.Ceiling(college_total * (MstSDt.Item(0).first_year_money) / divmoney)
+                        nextMoney = Math.Ceiling(college_total * (MstSDt.Item(0).next_year_money) / divmoney)
                     End If
                 End If
             End If
@@ -585,7 +591,7 @@ Partial Public Class Form1
                 End If
             End If
 
-            If f_chkCoNoDt.Item(0).sch_status_mno = "" Or _
+            If f_chkCoNoDt.Item(0).sch_status_mno = "" Or f_chkCoNoDt.Item(0).sch_status_mno = "幼稚園" Or _
             f_chkCoNoDt.Item(0).sch_status_mno = "小学校" Or _
             f_chkCoNoDt.Item(0).sch_status_mno = "中学校" Or _
             f_chkCoNoDt.Item(0).sch_status_mno = "高校" Then
@@ -685,6 +691,8 @@ Partial Public Class Form1
     Private Sub subeme_chi_edu_ele_school_val1_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles subeme_chi_edu_ele_school_val1.Validated
         Me.Eme_chi_edu_tbl2_1BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
+        Dim ele_total As Double
+        Double.TryParse(subeme_chi_edu_ele_school_val1.Text, ele_total)
 
         Dim subeme_chi_edu_tbl1_1DataTable As moneyDataSet.eme_chi_edu_tbl2_1DataTable
         ''@ 抽出２
@@ -733,15 +741,15 @@ Partial Public Class Form1
                 '@ 小学校・小学校２分割でない
                 If subeme_chi_edu_tbl1_1DataTable(0).sch_status_grade <> 1 Then
                     '@ ele_cv1(仮変数）＝Int(@学校教育２．入力教育費／@年額計算月数）
-                    ele_cv1 = Math.Ceiling(subeme_chi_edu_ele_school_val1.Text / (edu_mstDataTable(0).school_age - subeme_chi_edu_tbl1_1DataTable(0).sch_status_grade + 1))
+                    ele_cv1 = Math.Ceiling(ele_total / (edu_mstDataTable(0).school_age - subeme_chi_edu_tbl1_1DataTable(0).sch_status_grade + 1))
                     ele_cv2 = ele_cv1
                 Else
                     ''@ 小学校２分割の場合
                     '@ senFirst（一年目）＝Int(@学校教育２．単年度当初＋次年度以降*(@教育マスタの在学年数-1）
                     senFirst = edu_mstDataTable(0).first_year_money + edu_mstDataTable(0).next_year_money * (edu_mstDataTable(0).school_age - 1)
                     '@ ele_cv1（仮変数）
-                    ele_cv1 = Math.Ceiling(subeme_chi_edu_ele_school_val1.Text * edu_mstDataTable(0).first_year_money / senFirst)
-                    ele_cv2 = Math.Ceiling(subeme_chi_edu_ele_school_val1.Text * edu_mstDataTable(0).next_year_money / senFirst)
+                    ele_cv1 = Math.Ceiling(ele_total * edu_mstDataTable(0).first_year_money / senFirst)
+                    ele_cv2 = Math.Ceiling(ele_total * edu_mstDataTable(0).next_year_money / senFirst)
                 End If
                 ''中学校処理
             ElseIf subeme_chi_edu_tbl1_1DataTable(0).sch_status_mno = "大学" Or _
@@ -754,9 +762,9 @@ Partial Public Class Form1
                 '@ senFirst（一年目）＝Int(@学校教育２．単年度当初＋次年度以降*(@教育マスタの在学年数-1）
                 senFirst = edu_mstDataTable(0).first_year_money + edu_mstDataTable(0).next_year_money * (edu_mstDataTable(0).school_age - 1)
                 '@ ele_cv1（仮変数）開始年齢
-                ele_cv1 = Math.Ceiling(subeme_chi_edu_ele_school_val1.Text * edu_mstDataTable(0).first_year_money / senFirst)
+                ele_cv1 = Math.Ceiling(ele_total * edu_mstDataTable(0).first_year_money / senFirst)
                 '@ ele_cv2（仮変数）終了年齢
-                ele_cv2 = Math.Ceiling(subeme_chi_edu_ele_school_val1.Text * edu_mstDataTable(0).next_year_money / senFirst)
+                ele_cv2 = Math.Ceiling(ele_total * edu_mstDataTable(0).next_year_money / senFirst)
             End If
             Dim ele_mnth_age As Double = 0
             If subeme_chi_edu_tbl1_1DataTable(0).sch_status_grade = 6 Then
@@ -864,7 +872,7 @@ Partial Public Class Form1
                 ele_val6 = ele_cv2
                 ele_val12 = (1 + rev_IncreaseRate / 100) ^ ele_mnth_age * ele_cv2
             End If
-            If subeme_chi_edu_tbl1_1DataTable(0).sch_status_mno = "" Then
+            If subeme_chi_edu_tbl1_1DataTable(0).sch_status_mno = "" Or subeme_chi_edu_tbl1_1DataTable(0).sch_status_mno = "幼稚園" Then
                 If Not fam_stru_tblDataTable(0).Isfam_birthdayNull Then
                     Dim fam_brthDay() As String = Split(fam_stru_tblDataTable(0).fam_birthday, "/")
                     up_age = base_date(0) - fam_brthDay(0)
@@ -938,6 +946,8 @@ Partial Public Class Form1
     Private Sub maineme_chi_edu_mid_school_val5_Validated(sender As Object, e As EventArgs) Handles maineme_chi_edu_mid_school_val5.Validated
         Me.Eme_chi_edu_tbl1_5BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
+        Dim mid_total As Double
+        Double.TryParse(maineme_chi_edu_mid_school_val5.Text, mid_total)
         Dim tbl2db As moneyDataSet.eme_chi_edu_tbl1_5DataTable
         tbl2db = Eme_chi_edu_tbl1_5TableAdapter.GetData(CInt(Me.plan_sel_family_no.Text), CInt(Me.sel_fami_pat_no.Text))
         Dim fam_pat_tbl As moneyDataSet.fam_pat_tblDataTable
@@ -960,20 +970,20 @@ Partial Public Class Form1
         If mid_chi_dbtbl3.Rows.Count > 0 Then
             If tbl2db(0).sch_status_mno = "中学校" Then
                 If tbl2db(0).sch_status_grade <> 1 Then
-                    valcala = Math.Ceiling(CDbl(maineme_chi_edu_mid_school_val5.Text) / (mid_chi_dbtbl3(0).school_age - tbl2db(0).sch_status_grade + 1))
+                    valcala = Math.Ceiling(mid_total / (mid_chi_dbtbl3(0).school_age - tbl2db(0).sch_status_grade + 1))
                     valcalb = valcala
                 Else
                     valtotal3 = mid_chi_dbtbl3(0).first_year_money + (mid_chi_dbtbl3(0).next_year_money * (mid_chi_dbtbl3(0).school_age - 1))
-                    valcala = Math.Ceiling((CDbl(maineme_chi_edu_mid_school_val5.Text) * mid_chi_dbtbl3(0).first_year_money) / valtotal3)
-                    valcalb = Math.Ceiling((CDbl(maineme_chi_edu_mid_school_val5.Text) * mid_chi_dbtbl3(0).next_year_money) / valtotal3)
+                    valcala = Math.Ceiling((mid_total * mid_chi_dbtbl3(0).first_year_money) / valtotal3)
+                    valcalb = Math.Ceiling((mid_total * mid_chi_dbtbl3(0).next_year_money) / valtotal3)
                 End If
             ElseIf tbl2db(0).sch_status_mno = "大学" Or tbl2db(0).sch_status_mno = "高校" Then
                 valcala = 0
                 valcalb = valcala
             Else
                 valtotal3 = mid_chi_dbtbl3(0).first_year_money + (mid_chi_dbtbl3(0).next_year_money * (mid_chi_dbtbl3(0).school_age - 1))
-                valcala = Math.Ceiling((CDbl(maineme_chi_edu_mid_school_val5.Text) * mid_chi_dbtbl3(0).first_year_money) / valtotal3)
-                valcalb = Math.Ceiling((CDbl(maineme_chi_edu_mid_school_val5.Text) * mid_chi_dbtbl3(0).next_year_money) / valtotal3)
+                valcala = Math.Ceiling((mid_total * mid_chi_dbtbl3(0).first_year_money) / valtotal3)
+                valcalb = Math.Ceiling((mid_total * mid_chi_dbtbl3(0).next_year_money) / valtotal3)
             End If
 
             yeari3 = 0
@@ -1010,7 +1020,7 @@ Partial Public Class Form1
                 val_total33 = valcalb
                 val_up_total33 = (Math.Pow((1 + (incomecheck3 / 100)), yeari3) * valcalb)
             End If
-            If tbl2db(0).sch_status_mno = "" Or tbl2db(0).sch_status_mno = "小学校" Then
+            If tbl2db(0).sch_status_mno = "" Or tbl2db(0).sch_status_mno = "幼稚園" Or tbl2db(0).sch_status_mno = "小学校" Then
                 Dim agemem3 As Double
                 If memtbl(0).Isfam_birthdayNull = False Then
 
@@ -1066,6 +1076,8 @@ Partial Public Class Form1
     Private Sub maineme_chi_edu_mid_school_val6_Validated(sender As Object, e As EventArgs) Handles maineme_chi_edu_mid_school_val6.Validated
         Me.Eme_chi_edu_tbl1_6BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
+        Dim mid_total As Double
+        Double.TryParse(maineme_chi_edu_mid_school_val6.Text, mid_total)
         Dim tbl2db As moneyDataSet.eme_chi_edu_tbl1_6DataTable
         tbl2db = Eme_chi_edu_tbl1_6TableAdapter.GetData(CInt(Me.plan_sel_family_no.Text), CInt(Me.sel_fami_pat_no.Text))
         Dim fam_pat_tbl As moneyDataSet.fam_pat_tblDataTable
@@ -1088,20 +1100,20 @@ Partial Public Class Form1
         If mid_chi_dbtbl3.Rows.Count > 0 Then
             If tbl2db(0).sch_status_mno = "中学校" Then
                 If tbl2db(0).sch_status_grade <> 1 Then
-                    valcala = Math.Ceiling(CDbl(maineme_chi_edu_mid_school_val6.Text) / (mid_chi_dbtbl3(0).school_age - tbl2db(0).sch_status_grade + 1))
+                    valcala = Math.Ceiling(mid_total / (mid_chi_dbtbl3(0).school_age - tbl2db(0).sch_status_grade + 1))
                     valcalb = valcala
                 Else
                     valtotal3 = mid_chi_dbtbl3(0).first_year_money + (mid_chi_dbtbl3(0).next_year_money * (mid_chi_dbtbl3(0).school_age - 1))
-                    valcala = Math.Ceiling((CDbl(maineme_chi_edu_mid_school_val6.Text) * mid_chi_dbtbl3(0).first_year_money) / valtotal3)
-                    valcalb = Math.Ceiling((CDbl(maineme_chi_edu_mid_school_val6.Text) * mid_chi_dbtbl3(0).next_year_money) / valtotal3)
+                    valcala = Math.Ceiling((mid_total * mid_chi_dbtbl3(0).first_year_money) / valtotal3)
+                    valcalb = Math.Ceiling((mid_total * mid_chi_dbtbl3(0).next_year_money) / valtotal3)
                 End If
             ElseIf tbl2db(0).sch_status_mno = "大学" Or tbl2db(0).sch_status_mno = "高校" Then
                 valcala = 0
                 valcalb = valcala
             Else
                 valtotal3 = mid_chi_dbtbl3(0).first_year_money + (mid_chi_dbtbl3(0).next_year_money * (mid_chi_dbtbl3(0).school_age - 1))
-                valcala = Math.Ceiling((CDbl(maineme_chi_edu_mid_school_val6.Text) * mid_chi_dbtbl3(0).first_year_money) / valtotal3)
-                valcalb = Math.Ceiling((CDbl(maineme_chi_edu_mid_school_val6.Text) * mid_chi_dbtbl3(0).next_year_money) / valtotal3)
+                valcala = Math.Ceiling((mid_total * mid_chi_dbtbl3(0).first_year_money) / valtotal3)
+                valcalb = Math.Ceiling((mid_total * mid_chi_dbtbl3(0).next_year_money) / valtotal3)
             End If
 
             yeari3 = 0
@@ -1138,7 +1150,7 @@ Partial Public Class Form1
                 val_total33 = valcalb
                 val_up_total33 = (Math.Pow((1 + (incomecheck3 / 100)), yeari3) * valcalb)
             End If
-            If tbl2db(0).sch_status_mno = "" Or tbl2db(0).sch_status_mno = "小学校" Then
+            If tbl2db(0).sch_status_mno = "" Or tbl2db(0).sch_status_mno = "幼稚園" Or tbl2db(0).sch_status_mno = "小学校" Then
                 Dim agemem3 As Double
                 If memtbl(0).Isfam_birthdayNull = False Then
 
@@ -1194,6 +1206,8 @@ Partial Public Class Form1
     Private Sub maineme_chi_edu_mid_school_val7_Validated(sender As Object, e As EventArgs) Handles maineme_chi_edu_mid_school_val7.Validated
         Me.Eme_chi_edu_tbl1_7BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
+        Dim mid_total As Double
+        Double.TryParse(maineme_chi_edu_mid_school_val7.Text, mid_total)
         Dim tbl2db As moneyDataSet.eme_chi_edu_tbl1_7DataTable
         tbl2db = Eme_chi_edu_tbl1_7TableAdapter.GetData(CInt(Me.plan_sel_family_no.Text), CInt(Me.sel_fami_pat_no.Text))
         Dim fam_pat_tbl As moneyDataSet.fam_pat_tblDataTable
@@ -1216,20 +1230,20 @@ Partial Public Class Form1
         If mid_chi_dbtbl3.Rows.Count > 0 Then
             If tbl2db(0).sch_status_mno = "中学校" Then
                 If tbl2db(0).sch_status_grade <> 1 Then
-                    valcala = Math.Ceiling(CDbl(maineme_chi_edu_mid_school_val7.Text) / (mid_chi_dbtbl3(0).school_age - tbl2db(0).sch_status_grade + 1))
+                    valcala = Math.Ceiling(mid_total / (mid_chi_dbtbl3(0).school_age - tbl2db(0).sch_status_grade + 1))
                     valcalb = valcala
                 Else
                     valtotal3 = mid_chi_dbtbl3(0).first_year_money + (mid_chi_dbtbl3(0).next_year_money * (mid_chi_dbtbl3(0).school_age - 1))
-                    valcala = Math.Ceiling((CDbl(maineme_chi_edu_mid_school_val7.Text) * mid_chi_dbtbl3(0).first_year_money) / valtotal3)
-                    valcalb = Math.Ceiling((CDbl(maineme_chi_edu_mid_school_val7.Text) * mid_chi_dbtbl3(0).next_year_money) / valtotal3)
+                    valcala = Math.Ceiling((mid_total * mid_chi_dbtbl3(0).first_year_money) / valtotal3)
+                    valcalb = Math.Ceiling((mid_total * mid_chi_dbtbl3(0).next_year_money) / valtotal3)
                 End If
             ElseIf tbl2db(0).sch_status_mno = "大学" Or tbl2db(0).sch_status_mno = "高校" Then
                 valcala = 0
                 valcalb = valcala
             Else
                 valtotal3 = mid_chi_dbtbl3(0).first_year_money + (mid_chi_dbtbl3(0).next_year_money * (mid_chi_dbtbl3(0).school_age - 1))
-                valcala = Math.Ceiling((CDbl(maineme_chi_edu_mid_school_val7.Text) * mid_chi_dbtbl3(0).first_year_money) / valtotal3)
-                valcalb = Math.Ceiling((CDbl(maineme_chi_edu_mid_school_val7.Text) * mid_chi_dbtbl3(0).next_year_money) / valtotal3)
+                valcala = Math.Ceiling((mid_total * mid_chi_dbtbl3(0).first_year_money) / valtotal3)
+                valcalb = Math.Ceiling((mid_total * mid_chi_dbtbl3(0).next_year_money) / valtotal3)
             End If
 
             yeari3 = 0
@@ -1266,7 +1280,7 @@ Partial Public Class Form1
                 val_total33 = valcalb
                 val_up_total33 = (Math.Pow((1 + (incomecheck3 / 100)), yeari3) * valcalb)
             End If
-            If tbl2db(0).sch_status_mno = "" Or tbl2db(0).sch_status_mno = "小学校" Then
+            If tbl2db(0).sch_status_mno = "" Or tbl2db(0).sch_status_mno = "幼稚園" Or tbl2db(0).sch_status_mno = "小学校" Then
                 Dim agemem3 As Double
                 If memtbl(0).Isfam_birthdayNull = False Then
 
@@ -1322,6 +1336,8 @@ Partial Public Class Form1
     Private Sub maineme_chi_edu_mid_school_val8_Validated(sender As Object, e As EventArgs) Handles maineme_chi_edu_mid_school_val8.Validated
         Me.Eme_chi_edu_tbl1_8BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
+        Dim mid_total As Double
+        Double.TryParse(maineme_chi_edu_mid_school_val8.Text, mid_total)
         Dim tbl2db As moneyDataSet.eme_chi_edu_tbl1_8DataTable
         tbl2db = Eme_chi_edu_tbl1_8TableAdapter.GetData(CInt(Me.plan_sel_family_no.Text), CInt(Me.sel_fami_pat_no.Text))
         Dim fam_pat_tbl As moneyDataSet.fam_pat_tblDataTable
@@ -1344,20 +1360,20 @@ Partial Public Class Form1
         If mid_chi_dbtbl3.Rows.Count > 0 Then
             If tbl2db(0).sch_status_mno = "中学校" Then
                 If tbl2db(0).sch_status_grade <> 1 Then
-                    valcala = Math.Ceiling(CDbl(maineme_chi_edu_mid_school_val8.Text) / (mid_chi_dbtbl3(0).school_age - tbl2db(0).sch_status_grade + 1))
+                    valcala = Math.Ceiling(mid_total / (mid_chi_dbtbl3(0).school_age - tbl2db(0).sch_status_grade + 1))
                     valcalb = valcala
                 Else
                     valtotal3 = mid_chi_dbtbl3(0).first_year_money + (mid_chi_dbtbl3(0).next_year_money * (mid_chi_dbtbl3(0).school_age - 1))
-                    valcala = Math.Ceiling((CDbl(maineme_chi_edu_mid_school_val8.Text) * mid_chi_dbtbl3(0).first_year_money) / valtotal3)
-                    valcalb = Math.Ceiling((CDbl(maineme_chi_edu_mid_school_val8.Text) * mid_chi_dbtbl3(0).next_year_money) / valtotal3)
+                    valcala = Math.Ceiling((mid_total * mid_chi_dbtbl3(0).first_year_money) / valtotal3)
+                    valcalb = Math.Ceiling((mid_total * mid_chi_dbtbl3(0).next_year_money) / valtotal3)
                 End If
             ElseIf tbl2db(0).sch_status_mno = "大学" Or tbl2db(0).sch_status_mno = "高校" Then
                 valcala = 0
                 valcalb = valcala
             Else
                 valtotal3 = mid_chi_dbtbl3(0).first_year_money + (mid_chi_dbtbl3(0).next_year_money * (mid_chi_dbtbl3(0).school_age - 1))
-                valcala = Math.Ceiling((CDbl(maineme_chi_edu_mid_school_val8.Text) * mid_chi_dbtbl3(0).first_year_money) / valtotal3)
-                valcalb = Math.Ceiling((CDbl(maineme_chi_edu_mid_school_val8.Text) * mid_chi_dbtbl3(0).next_year_money) / valtotal3)
+                valcala = Math.Ceiling((mid_total * mid_chi_dbtbl3(0).first_year_money) / valtotal3)
+                valcalb = Math.Ceiling((mid_total * mid_chi_dbtbl3(0).next_year_money) / valtotal3)
             End If
 
             yeari3 = 0
@@ -1394,7 +1410,7 @@ Partial Public Class Form1
                 val_total33 = valcalb
                 val_up_total33 = (Math.Pow((1 + (incomecheck3 / 100)), yeari3) * valcalb)
             End If
-            If tbl2db(0).sch_status_mno = "" Or tbl2db(0).sch_status_mno = "小学校" Then
+            If tbl2db(0).sch_status_mno = "" Or tbl2db(0).sch_status_mno = "幼稚園" Or tbl2db(0).sch_status_mno = "小学校" Then
                 Dim agemem3 As Double
                 If memtbl(0).Isfam_birthdayNull = False Then
 
@@ -1451,6 +1467,8 @@ Partial Public Class Form1
 
         Eme_chi_edu_tbl3_3BindingSource.EndEdit()
         TableAdapterManager.UpdateAll(Me.MoneyDataSet)
+        Dim college_total As Double
+        Double.TryParse(maininc_chi_edu_college_school_val3.Text, college_total)
         Dim fam_pat_data As MONEY_BALANCE_PLANNING.moneyDataSet.eme_chi_edu_tbl3_3DataTable
         fam_pat_data = Eme_chi_edu_tbl3_3TableAdapter.GetData(plan_sel_family_no.Text, sel_fami_pat_no.Text)
         '家族位置データ
@@ -1486,29 +1504,29 @@ Partial Public Class Form1
             ElseIf fam_pat_data.Item(0).sch_status_mno = "大学" Then
                 If fam_pat_data.Item(0).sch_status_grade <> 1 Then
                     If edu_mst(0).school_age >= fam_pat_data.Item(0).sch_status_grade Then
-                        uni_school_first_year_val = Math.Ceiling(maininc_chi_edu_college_school_val3.Text / (edu_mst(0).school_age - fam_pat_data.Item(0).sch_status_grade + 1))
+                        uni_school_first_year_val = Math.Ceiling(college_total / (edu_mst(0).school_age - fam_pat_data.Item(0).sch_status_grade + 1))
                         uni_school_next_year_val = uni_school_first_year_val
                     End If
                 Else
                     If fam_pat_data.Item(0).area_mno = "仕送り" Then
                         all = edu_mst(0).first_year_money + edu_mst(0).send_money + (edu_mst(0).next_year_money + edu_mst(0).send_money) * (edu_mst(0).school_age - 1)
-                        uni_school_first_year_val = Math.Ceiling(maininc_chi_edu_college_school_val3.Text * (edu_mst(0).first_year_money + edu_mst(0).send_money) / all)
-                        uni_school_next_year_val = Math.Ceiling(maininc_chi_edu_college_school_val3.Text * (edu_mst(0).next_year_money + edu_mst(0).send_money) / all)
+                        uni_school_first_year_val = Math.Ceiling(college_total * (edu_mst(0).first_year_money + edu_mst(0).send_money) / all)
+                        uni_school_next_year_val = Math.Ceiling(college_total * (edu_mst(0).next_year_money + edu_mst(0).send_money) / all)
                     Else
                         all = edu_mst(0).first_year_money + edu_mst(0).next_year_money * (edu_mst(0).school_age - 1)
-                        uni_school_first_year_val = Math.Ceiling(maininc_chi_edu_college_school_val3.Text * edu_mst(0).first_year_money / all)
-                        uni_school_next_year_val = Math.Ceiling(maininc_chi_edu_college_school_val3.Text * edu_mst(0).next_year_money / all)
+                        uni_school_first_year_val = Math.Ceiling(college_total * edu_mst(0).first_year_money / all)
+                        uni_school_next_year_val = Math.Ceiling(college_total * edu_mst(0).next_year_money / all)
                     End If
                 End If
             Else
                 If fam_pat_data.Item(0).area_mno = "仕送り" Then
                     all = edu_mst(0).first_year_money + edu_mst(0).send_money + (edu_mst(0).next_year_money + edu_mst(0).send_money) * (edu_mst(0).school_age - 1)
-                    uni_school_first_year_val = Math.Ceiling(maininc_chi_edu_college_school_val3.Text * (edu_mst(0).first_year_money + edu_mst(0).send_money) / all)
-                    uni_school_next_year_val = Math.Ceiling(maininc_chi_edu_college_school_val3.Text * (edu_mst(0).next_year_money + edu_mst(0).send_money) / all)
+                    uni_school_first_year_val = Math.Ceiling(college_total * (edu_mst(0).first_year_money + edu_mst(0).send_money) / all)
+                    uni_school_next_year_val = Math.Ceiling(college_total * (edu_mst(0).next_year_money + edu_mst(0).send_money) / all)
                 Else
                     all = edu_mst(0).first_year_money + edu_mst(0).next_year_money * (edu_mst(0).school_age - 1)
-                    uni_school_first_year_val = Math.Ceiling(maininc_chi_edu_college_school_val3.Text * edu_mst(0).first_year_money / all)
-                    uni_school_next_year_val = Math.Ceiling(maininc_chi_edu_college_school_val3.Text * edu_mst(0).next_year_money / all)
+                    uni_school_first_year_val = Math.Ceiling(college_total * edu_mst(0).first_year_money / all)
+                    uni_school_next_year_val = Math.Ceiling(college_total * edu_mst(0).next_year_money / all)
                 End If
             End If
 
@@ -1667,7 +1685,7 @@ Partial Public Class Form1
                     uni_year6_upval = (1 + edu_up_per / 100) ^ a * uni_school_next_year_val
                 End If
             End If
-            If fam_pat_data.Item(0).sch_status_mno = "" Or fam_pat_data.Item(0).sch_status_mno = "小学校" Or fam_pat_data.Item(0).sch_status_mno = "中学校" Or fam_pat_data.Item(0).sch_status_mno = "高校" Then
+            If fam_pat_data.Item(0).sch_status_mno = "" Or fam_pat_data.Item(0).sch_status_mno = "幼稚園" Or fam_pat_data.Item(0).sch_status_mno = "小学校" Or fam_pat_data.Item(0).sch_status_mno = "中学校" Or fam_pat_data.Item(0).sch_status_mno = "高校" Then
                 Dim ag As Double
                 If fam_snto1.Item(0).Isfam_birthdayNull = False Then
                     Dim f_birth As String()
