@@ -110,14 +110,18 @@ Partial Public Class Form1
 
 
             Dim msg As String = books.Name.ToString
-            ' An exception from this loop or any earlier step is swallowed, and Finally still runs
-            ' ExcelKill.
             Do Until msg = ""
-                msg = books.Name.ToString
+                Try
+                    msg = books.Name.ToString
+                Catch comEx As System.Runtime.InteropServices.COMException
+                    msg = ""
+                End Try
                 System.Windows.Forms.Application.DoEvents()
                 System.Threading.Thread.Sleep(500)
             Loop
         Catch ex As Exception
+            prog.Close()
+            MsgBox(ex.Message)
         Finally
             obj.ExcelKill()
         End Try
