@@ -52,6 +52,7 @@ Partial Public Class Form1
     Private Sub savingCashFlow()
         obj.ExcelKill()
 
+        Try
         Dim app As New Excel.Application
         ' Here the template in report is opened and filled, and the output copy is replaced later
         ' by SaveAs.
@@ -68,12 +69,11 @@ Partial Public Class Form1
         'タイミングの都合で、事前にOBJを一度読み込ませる。
         Dim obj3 As Object = allSheets.Item(1)
         Dim obj4 As Object = allSheets.Item(1)
-        ' A sheet name missing from the template raises an error, and here that happens outside
-        ' the Try, so ExcelKill in Finally is not reached.
+        ' A sheet name missing from the template raises an error, which is caught and followed by
+        ' ExcelKill.
         obj3 = allSheets.Item("収支グラフ　現状")
         obj4 = allSheets.Item("貯蓄残高推移グラフ　現状")
 
-        Try
             prog.Show()
             ' Maximum equals the bar's pixel width, so progress values are pixels: a 200 px bar is
             ' set to 100, then 198.
