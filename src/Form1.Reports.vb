@@ -42,7 +42,11 @@ Partial Public Class Form1
 
         Dim strName As String = book.Name.ToString
         Do Until strName = ""
-            strName = book.Name.ToString
+            Try
+                strName = book.Name.ToString
+            Catch exClosed As Exception
+                strName = ""
+            End Try
             System.Windows.Forms.Application.DoEvents()
             Threading.Thread.Sleep(500)
         Loop
