@@ -1360,9 +1360,8 @@ Partial Public Class SyvolioExcel
                     End If
                 End If
             Next
-            ' Skipped when house_ix is 0, so with a single house, property_tax is not taken off in
-            ' its house_sche year.
-            If house_ix > 0 Then
+            ' In each house's house_sche year, property_tax is taken off once more.
+            If Eme_house_tbl.Rows.Count > 0 Then
                 For wy As Integer = 0 To house_ix
                     If house_sche(wy) = yy2 Then
                         If Not Eme_house_tbl(wy).Isproperty_taxNull Then
