@@ -905,8 +905,8 @@ Partial Public Class SyvolioExcel
             cd_p(0) = 0
 
             xlSheet.Cells(40, 6) = hai_kyuyo(0) + helper_charge_p(0) + helper_charge_m(0)
-            ' Row 41 starts at 0 in the first year; interest only begins to accrue from the second
-            ' year.
+            ' Row 41 has no interest in the first year; interest only begins to accrue from the
+            ' second year.
             xlSheet.Cells(41, 6) = 0
         Else
             hai_kyuyo(0) = 0
@@ -918,6 +918,9 @@ Partial Public Class SyvolioExcel
         End If
         Dim ratio_total As Double
         Dim ratio_leisure_exp(99) As Double
+        ratio_total = living_exp_pi_p(0) + living_exp_pi_m(0)
+        ratio_leisure_exp(0) = ratio_total
+        xlSheet.Cells(41, 6) = Math.Round(ratio_leisure_exp(0), 0, MidpointRounding.AwayFromZero)
         Dim j4 As Double
         For j4 = base_date + 1 To hatu_date
             yc = j4 - base_date
