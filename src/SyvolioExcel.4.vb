@@ -1910,6 +1910,9 @@ Partial Public Class SyvolioExcel
     '資金④
     Dim fund4_total(99) As Double
     Dim fund4_zanndaka As Double
+    fund4_zanndaka = fund4_in(0) + fund4_out(0)
+    fund4_total(0) = fund4_zanndaka
+    xlSheet.Cells(55, 6) = Math.Round(fund4_total(0), 0, MidpointRounding.AwayFromZero)
 
     For i = base_year + 1 To end_year
       Dim position_no As Integer
@@ -1932,8 +1935,8 @@ Partial Public Class SyvolioExcel
       fund3_interest2(position_no) = fund3_interest(position_no)
       xlSheet.Cells(54, position_no3) = Math.Round(fund3_zanndaka(position_no), 0, MidpointRounding.AwayFromZero)
 
-      ' fund4_zanndaka carries over from year to year. fund4_total(0) is never set, so year 0
-      ' counts 0 for fund ④, matching the 0 written in row 55 column 6.
+      ' fund4_zanndaka carries over from year to year, starting from the year 0 transfers of
+      ' fund ④.
       fund4_zanndaka = fund4_zanndaka + interest_val + fund4_in(position_no) + fund4_out(position_no)
       fund4_total(position_no) = fund4_zanndaka
       xlSheet.Cells(55, position_no3) = Math.Round(fund4_total(position_no), 0, MidpointRounding.AwayFromZero)
