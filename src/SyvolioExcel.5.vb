@@ -1374,9 +1374,8 @@ Partial Public Class SyvolioExcel
                 End If
             Next
 
-            ' Runs only when ti_lm_3 is above 0. In the year equal to a slot's sche_year, that
-            ' house's property tax is deducted.
-            If ti_lm_3 > 0 Then
+            ' In the year equal to a slot's sche_year, that house's property tax is deducted.
+            If eme_house_y6.Rows.Count > 0 Then
                 For i_wo As Integer = 0 To ti_lm_3
                     If ti_lm_as_00_5(i_wo) = b_age03 Then
                         If Not eme_house_y6.Item(i_wo).Isproperty_taxNull Then
@@ -1529,7 +1528,7 @@ Partial Public Class SyvolioExcel
 
         If fin_asset_sum3 > 0 Then
             fin_asset_y6_t(0) = fin_asset_sum3.Value
-            ' The row-56 running total starts at 0 in year 0 whatever the starting balance is.
+            ' The row-56 running total has no gain in year 0 whatever the starting balance is.
             fin_asset_y6_t1(0) = (fin_asset_sum3 + fin_asset_y4_t(0) + fin_asset_y7_t(0)).Value
             fin_asset_data05_t(0) = 0
             fin_asset_data06_t(0) = 0
@@ -1546,6 +1545,9 @@ Partial Public Class SyvolioExcel
 
         Dim fin_asset_total_t As Double() = New Double(99) {}
         Dim fin_asset_total As Double
+        fin_asset_total = fin_asset_data03_t(0) + fin_asset_data04_t(0)
+        fin_asset_total_t(0) = fin_asset_total
+        xlSheet.Cells(56, 6) = Math.Round(fin_asset_total_t(0), 0, MidpointRounding.AwayFromZero)
 
         For i_zb As Double = now_year + 1 To end_year
             yy_fit_sp_t = i_zb - now_year
@@ -1562,8 +1564,7 @@ Partial Public Class SyvolioExcel
             fin_asset_data06_t(yy_fit_sp_t) = fin_asset_data05_t(yy_fit_sp_t)
             xlSheet.Cells(55, col_t) = Math.Round(fin_asset_y6_t(yy_fit_sp_t), 0, MidpointRounding.AwayFromZero)
             ' fin_asset_total is never reset, so row 56 is cumulative: all gains so far plus every
-            ' ④ inflow and outflow from offset 1 on. Offset 0 is never visited, so ④ amounts dated
-            ' there do not enter it.
+            ' ④ inflow and outflow, those of offset 0 included.
             fin_asset_total = fin_asset_total + gain_val + fin_asset_data03_t(yy_fit_sp_t) + fin_asset_data04_t(yy_fit_sp_t)
             fin_asset_total_t(yy_fit_sp_t) = fin_asset_total
             xlSheet.Cells(56, col_t) = Math.Round(fin_asset_total_t(yy_fit_sp_t), 0, MidpointRounding.AwayFromZero)
@@ -1582,7 +1583,7 @@ Partial Public Class SyvolioExcel
             xlSheet.Cells(39, yy_fit_sp_t) = balance_all
             xlSheet.Cells(41, yy_fit_sp_t) = balance_in
             ' Row 59 adds the ③ balance, the row-56 running total, and the ② and ① balances to the
-            ' remaining balance. The row-56 part is always 0 at offset 0.
+            ' remaining balance. The row-56 part holds only the ④ transfers at offset 0.
             xlSheet.Cells(59, yy_fit_sp_t) = balance_all + (fin_asset_y6_t1(b_age03) + fin_asset_total_t(b_age03) + fin_asset_y2_t1(b_age03) + fin_asset_data01_t(b_age03))
             ' Row 60 shows remaining spending as a negative number.
             xlSheet.Cells(60, yy_fit_sp_t) = expend_y_y8_t81(b_age03) * -1
