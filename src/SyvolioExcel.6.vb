@@ -1449,9 +1449,9 @@ Partial Public Class SyvolioExcel
                     End If
                 End If
             Next
-            ' With more than one house slot in use, property tax is taken off once more in the
-            ' year equal to each house's schedule length.
-            If nowhousenum > 0 Then
+            ' Property tax is taken off once more in the year equal to each house's schedule
+            ' length.
+            If ele.Rows.Count > 0 Then
                 For h = 0 To nowhousenum
                     If housesum(h) = k2 Then
                         If (ele(h).Isproperty_taxNull = False) Then
@@ -1622,6 +1622,9 @@ Partial Public Class SyvolioExcel
 
         Dim risoku As Double
         Dim risoku_sum() As Double = Array.CreateInstance(GetType(Double), 100)
+        risoku = kin_rezult4(0) + kin_rezult1(0)
+        risoku_sum(0) = risoku
+        xlSheet.Cells(56, 6) = Math.Round(risoku_sum(0), 0, MidpointRounding.AwayFromZero)
         Dim fin_prev As Double
         Dim fin_rate As Double
         ' Asset ③ is not compounded. Its balance only moves by transfers. The yearly interest is
