@@ -174,6 +174,31 @@ Public Class ReportsTests
     End Sub
 
     <Fact>
+    Public Sub SavingGraph_on_the_living_plan_takes_a_first_year_transfer_out_of_fund_four_off_its_running_total()
+        '④ から 利子・配当・不動産 へ、最初の年（本人 43 歳）に 100
+        Exec("INSERT INTO from_to_tbl (family_no, fami_pat_no, from_to_no, from_no, to_no, val, flg, [year]) VALUES (1, 1, 1, '④', '利子・配当・不動産', 100, 1, 43)")
+        Dim f = OpenForm1()
+        f.saving_graph_btn.PerformClick()
+
+        Dim doc = Book("saving_graph.xls")
+        Assert.Equal("-100", Cell(doc, 1, 41, 6))
+        Assert.Equal("-100", Cell(doc, 1, 41, 7))
+    End Sub
+
+    <Fact>
+    Public Sub CashFlow_on_the_client_emergency_tab_takes_a_first_year_transfer_out_of_fund_four_off_its_running_total()
+        Exec("INSERT INTO from_to_tbl (family_no, fami_pat_no, from_to_no, from_no, to_no, val, flg, [year]) VALUES (1, 1, 1, '④', '利子・配当・不動産', 100, 1, 43)")
+        Dim f = OpenForm1()
+        f.main_program_tabcontrol.SelectedTab = f.maineme_future_lifeeve_tab
+        Application.DoEvents()
+        f.cash_flow_btn.PerformClick()
+
+        Dim doc = Book("cash_flow_s1.xls")
+        Assert.Equal("-100", Cell(doc, 1, 55, 6))
+        Assert.Equal("-100", Cell(doc, 1, 55, 7))
+    End Sub
+
+    <Fact>
     Public Sub Cover_writes_the_family_and_pattern_heading()
         Dim f = OpenForm1()
         f.Cover_btn.PerformClick()
