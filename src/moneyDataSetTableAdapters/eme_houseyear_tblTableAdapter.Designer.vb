@@ -186,11 +186,11 @@ Namespace moneyDataSetTableAdapters
             Me._commandCollection(0).Parameters.Add("@fami_pat_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(1) = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._commandCollection(1).Connection = Me.Connection
-            Me._commandCollection(1).CommandText = "SELECT SUM(loan_val) AS loan_val, SUM(insurance) AS insurance, SUM(pf_ce_all) AS pf_ce_all, SUM(prop"& _ 
+            Me._commandCollection(1).CommandText = "SELECT house_no, SUM(loan_val) AS loan_val, SUM(insurance) AS insurance, SUM(pf_ce_all) AS pf_ce_all, SUM(prop"& _ 
                 "erty_tax) AS property_tax, SUM(aid_val) AS aid_val, SUM(house_all) AS house_all, SUM(house_oth) AS h"& _ 
                 "ouse_oth, [year], SUM(down_payment) AS down_payment FROM eme_houseyear_tbl WHERE (family_no = @famil"& _ 
                 "y_no) AND (fami_pat_no = @fami_pat_no) AND (emergency_no = @emergency_no) AND ([year] >= @from_year)"& _ 
-                " AND ([year] <= @to_year) GROUP BY [year] ORDER BY [year]"
+                " AND ([year] <= @to_year) GROUP BY house_no, [year] ORDER BY [year]"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(1).Parameters.Add("@family_no", Global.System.Data.SqlDbType.Int)
             Me._commandCollection(1).Parameters.Add("@fami_pat_no", Global.System.Data.SqlDbType.Int)
