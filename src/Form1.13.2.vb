@@ -121,11 +121,11 @@ Partial Public Class Form1
 
                 Case 1
                     For i As Integer = 0 To tables.Rows.Count - 1
-                        If i <> e.RowIndex Then
+                        If IsDBNull(dgv.Item(6, e.RowIndex).Value) OrElse dgv.Item(6, e.RowIndex).Value <> tables(i).id Then
                             If tables(i).Isrelation_mnoNull = False Then
                                 If age_text = tables(i).relation_mno Then
-                                    ' This matches rows by position, and the relation text must
-                                    ' match exactly.
+                                    ' This matches rows by the id in cell 6, like the name check,
+                                    ' and the relation text must match exactly.
                                     profile_family_datalist.Rows(e.RowIndex).ErrorText = "同じ続柄は設定できません。"
                                     MessageBox.Show("同じ続柄は設定できません。")
                                     e.Cancel = True
@@ -136,8 +136,7 @@ Partial Public Class Form1
 
                     ' This second pass applies only to 本人 and 配偶者. The edit is rejected, with no
                     ' message, when another stored row already holds that relation and its id
-                    ' differs from the id in cell 6 of this row. Unlike the loop above, it
-                    ' compares by id rather than by position.
+                    ' differs from the id in cell 6 of this row.
                     For i As Integer = 0 To tables.Rows.Count - 1
                         If tables(i).Isrelation_mnoNull = False Then
                             If age_text = "本人" And tables(i).relation_mno = "本人" And dgv.Item(6, e.RowIndex).Value <> tables(i).id Then
@@ -152,9 +151,10 @@ Partial Public Class Form1
                     Next
 
                     If age_text = "子供１" Or age_text = "子供２" Or age_text = "子供３" Or age_text = "子供４" Or age_text = "子供５" Or age_text = "子供６" Or age_text = "子供７" Or age_text = "子供８" Then
-                        ' Both the name in cell 0 and the birth date in cell 2 must be filled for
-                        ' the education update to run.
-                        If Not IsDBNull(dgv.Item(0, e.RowIndex).Value) Then
+                        ' The relation must not have been rejected above, and both the name in
+                        ' cell 0 and the birth date in cell 2 must be filled for the education
+                        ' update to run.
+                        If Not e.Cancel AndAlso Not IsDBNull(dgv.Item(0, e.RowIndex).Value) Then
                             If Not IsDBNull(dgv.Item(2, e.RowIndex).Value) Then
                                 Dim str() As String
                                 str = child_check(dgv.Item(2, e.RowIndex).Value)
