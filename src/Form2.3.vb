@@ -19,7 +19,7 @@ Partial Public Class Form2
             ' 101 slots.
             ReDim Preserve conditions(position)
             Dim oPath As String = obj.dataOut(SaveFileDialog1, conditions)
-            Dim ePath As String = oPath.Replace(".opd", ".enc")
+            Dim ePath As String = System.IO.Path.ChangeExtension(oPath, ".enc")
             ' Encrypts into a sibling .enc file; the plain export at oPath is still on disk at
             ' this point.
             obj.EncryptFile(oPath, ePath, "YOUR_PASSWORD")
