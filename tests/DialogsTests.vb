@@ -241,4 +241,23 @@ Public Class DialogsTests
         Assert.Equal(one, Balances(f21.dg_f))
     End Sub
 
+    <Fact>
+    Public Sub J27_Form21_without_family_rows_starts_at_age_1_and_moves_are_undone()
+        Exec("DELETE FROM fam_stru_tbl WHERE family_no = 1 AND fami_pat_no = 1")
+        OpenForm1()
+        Dim f21 = OpenForm21()
+        Assert.Equal("1歳", f21.dg_f.Columns(0).HeaderText)
+        Assert.Equal("100歳", f21.dg_f.Columns(f21.dg_f.ColumnCount - 1).HeaderText)
+
+        '10歳から毎年 10 を ①→③、3歳で一時的に 50 を ①→②、ひとつずつ戻す
+        SelectMove(f21, 9, "①", "③", "10")
+        f21.cont_move_btn.PerformClick()
+        SelectMove(f21, 2, "①", "②", "50")
+        f21.tmp_move_btn.PerformClick()
+        Assert.Equal(2, CInt(Scalar("SELECT COUNT(*) FROM from_to_tbl WHERE family_no = 1 AND fami_pat_no = 1")))
+        f21.back_btn.PerformClick()
+        f21.back_btn.PerformClick()
+        Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM from_to_tbl WHERE family_no = 1 AND fami_pat_no = 1")))
+    End Sub
+
 End Class

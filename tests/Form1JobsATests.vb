@@ -107,6 +107,8 @@ Public Class Form1JobsATests
         '本人と同じ名前は受け付けない
         Assert.False(TypeCell(g, 0, 1, "山田 太郎"))
         Assert.Equal({"同じ名前がありますので変更してください。"}, Messages)
+        '断った名前は子供１の教育の行に入らない
+        Assert.Equal("山田 一郎", Scalar("SELECT child_edu_fs_no FROM child_edu_tbl WHERE family_no = 1 AND fami_pat_no = 1 AND child_edu_no = 1"))
 
         '名前を直すと、子供１の教育の行に名前と基準日（2024/04/01）の学年が入る
         g.EditingControl.Text = "山田 二郎"
@@ -115,6 +117,12 @@ Public Class Form1JobsATests
         Assert.Equal("山田 二郎", Scalar("SELECT child_edu_fs_no FROM child_edu_tbl WHERE family_no = 1 AND fami_pat_no = 1 AND child_edu_no = 1"))
         Assert.Equal("小学校", Scalar("SELECT sch_status_mno FROM child_edu_tbl WHERE family_no = 1 AND fami_pat_no = 1 AND child_edu_no = 1"))
         Assert.Equal(2L, Scalar("SELECT sch_status_grade FROM child_edu_tbl WHERE family_no = 1 AND fami_pat_no = 1 AND child_edu_no = 1"))
+
+        '形は合っていても無い日付（2月30日）は落ちずに断る
+        Messages.Clear()
+        Assert.False(TypeCell(g, 2, 1, "2015/02/30"))
+        Assert.Equal({"生年月日は、西暦で例：1974/02/03の形式で入れてください"}, Messages)
+        PressKey(g, Keys.Escape)
     End Sub
 
     <Fact>
