@@ -23,25 +23,24 @@ Partial Public Class Form8
         Dim Fam_stru As moneyDataSet.fam_stru_tblDataTable = Fam_stru_tblTableAdapter.GetDataBy1(family_no_text.Text, fami_pat_no_text.Text, Eme_chi_edu_tbl(0).child_edu_fs_no)
         Dim uni_class As Double = 0
         ' A field equal to Nothing means it holds its default zero, so a zero counts as unset.
-        ' Each set field adds its own position, not 1. For example, preuni1 and preuni3 set gives
-        ' 4.
+        ' Each set field adds 1. For example, preuni1 and preuni3 set gives 2.
         If Eme_chi_edu_tbl(0).preuni1_val <> Nothing Then
             uni_class = uni_class + 1
         End If
         If Eme_chi_edu_tbl(0).preuni2_val <> Nothing Then
-            uni_class = uni_class + 2
+            uni_class = uni_class + 1
         End If
         If Eme_chi_edu_tbl(0).preuni3_val <> Nothing Then
-            uni_class = uni_class + 3
+            uni_class = uni_class + 1
         End If
         If Eme_chi_edu_tbl(0).preuni4_val <> Nothing Then
-            uni_class = uni_class + 4
+            uni_class = uni_class + 1
         End If
         If Eme_chi_edu_tbl(0).preuni5_val <> Nothing Then
-            uni_class = uni_class + 5
+            uni_class = uni_class + 1
         End If
         If Eme_chi_edu_tbl(0).preuni6_val <> Nothing Then
-            uni_class = uni_class + 6
+            uni_class = uni_class + 1
         End If
         ' The text is converted implicitly, so empty or non-numeric input throws here. Nothing has
         ' been projected by that point, although the save above has already run.
