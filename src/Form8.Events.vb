@@ -34,11 +34,11 @@ Partial Public Class Form8
         '入学年に何人いるか計算用
         Dim yo As Double = 0
         If eme_chi_edu_tbl(0).preuni1_val <> 0 Then yo = yo + 1
-        If eme_chi_edu_tbl(0).preuni2_val <> 0 Then yo = yo + 2
-        If eme_chi_edu_tbl(0).preuni3_val <> 0 Then yo = yo + 3
-        If eme_chi_edu_tbl(0).preuni4_val <> 0 Then yo = yo + 4
-        If eme_chi_edu_tbl(0).preuni5_val <> 0 Then yo = yo + 5
-        If eme_chi_edu_tbl(0).preuni6_val <> 0 Then yo = yo + 6
+        If eme_chi_edu_tbl(0).preuni2_val <> 0 Then yo = yo + 1
+        If eme_chi_edu_tbl(0).preuni3_val <> 0 Then yo = yo + 1
+        If eme_chi_edu_tbl(0).preuni4_val <> 0 Then yo = yo + 1
+        If eme_chi_edu_tbl(0).preuni5_val <> 0 Then yo = yo + 1
+        If eme_chi_edu_tbl(0).preuni6_val <> 0 Then yo = yo + 1
 
         Dim uni2_val As Integer = CInt(uni2_val_text.Text)
         Dim up_year As Integer = 23 + yo - fam_stru_tbl(0).age - 5
