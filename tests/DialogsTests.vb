@@ -161,6 +161,49 @@ Public Class DialogsTests
     End Sub
 
     <Fact>
+    Public Sub J26_Form8_income_loss_scenario_total_follows()
+        Exec("INSERT INTO eme_chi_edu_tbl (family_no, fami_pat_no, emergency_pat_no, child_edu_no, child_edu_fs_no) VALUES (1, 1, 3, 2, '山田 一郎')")
+        Dim f1 = OpenForm1()
+
+        'Form1 の maininc_chi_edu_*_val_det_btn2 と同じく開く（本人就労不能）
+        App.MyProject.Forms.Form8.family_no_text.Text = f1.plan_sel_family_no.Text
+        App.MyProject.Forms.Form8.fami_pat_no_text.Text = f1.sel_fami_pat_no.Text
+        App.MyProject.Forms.Form8.edu_type.Text = 2
+        App.MyProject.Forms.Form8.status_type.Text = 3
+        App.MyProject.Forms.Form8.Show()
+        Dim f8 = App.MyProject.Forms.Form8
+
+        '3年目（2歳の年、1年後）に 100000
+        f8.kind3_val_text.Text = "100000"
+        RaiseValidated(f8.kind3_val_text)
+
+        Assert.Equal("102000", f1.maininc_child_edu_all_text.Text)
+        Assert.Equal(102000, CInt(Scalar("SELECT education_all FROM emergency_pat_tbl WHERE family_no = 1 AND fami_pat_no = 1 AND emergency_pat_no = 3")))
+    End Sub
+
+    <Fact>
+    Public Sub J26_Form8_university_years_shift_by_the_preparation_years()
+        '大学準備 1・2年目に記入あり（2年）
+        Exec("INSERT INTO eme_chi_edu_tbl (family_no, fami_pat_no, emergency_pat_no, child_edu_no, child_edu_fs_no, preuni1_val, preuni2_val) VALUES (1, 1, 1, 2, '山田 一郎', 500000, 500000)")
+        Dim f1 = OpenForm1()
+        App.MyProject.Forms.Form8.family_no_text.Text = f1.plan_sel_family_no.Text
+        App.MyProject.Forms.Form8.fami_pat_no_text.Text = f1.sel_fami_pat_no.Text
+        App.MyProject.Forms.Form8.edu_type.Text = 2
+        App.MyProject.Forms.Form8.status_type.Text = 1
+        App.MyProject.Forms.Form8.Show()
+        Dim f8 = App.MyProject.Forms.Form8
+
+        '大学2年目は 17 + 2 年後、3年目は 18 + 2 年後
+        f8.uni2_val_text.Text = "1000000"
+        RaiseValidated(f8.uni2_val_text)
+        f8.uni3_val_text.Text = "1000000"
+        RaiseValidated(f8.uni3_val_text)
+
+        Assert.Equal(CInt(Math.Pow(1.02, 19) * 1000000), CInt(Scalar("SELECT uni2_upval FROM eme_chi_edu_tbl WHERE emergency_pat_no = 1 AND child_edu_no = 2")))
+        Assert.Equal(CInt(Math.Pow(1.02, 20) * 1000000), CInt(Scalar("SELECT uni3_upval FROM eme_chi_edu_tbl WHERE emergency_pat_no = 1 AND child_edu_no = 2")))
+    End Sub
+
+    <Fact>
     Public Sub J29_Form7_growth_rate_is_stored()
         OpenForm1()
         'Form1 の master_btn（Form23 の mst_btn も同じ）と同じく開く
