@@ -192,8 +192,8 @@ Partial Public Class Form1
 
             ' For grades 2 to 6, years before the current grade are zero and the current grade is
             ' at m = 0. The separate first-year amount ele_val is used only for grade 1 and for an
-            ' empty status. If the grade is outside 1 to 6 and the status is not empty, all twelve
-            ' values stay at their default of zero.
+            ' empty or pre-school status. If the grade is outside 1 to 6 and the status is neither,
+            ' all twelve values stay at their default of zero.
             If child_edu_tbl2(0).sch_status_grade = 6 Then
                 ele1_val = 0
                 ele1_upval = 0
@@ -307,9 +307,9 @@ Partial Public Class Form1
                 ele6_upval = (1 + g / 100) ^ m * ele_val_1
             End If
 
-            ' An empty status means the child is not yet in school. The number of years until
-            ' first grade comes from the age in school years, with April 1 as the cut-off.
-            If child_edu_tbl2(0).sch_status_mno = "" Then
+            ' An empty or pre-school status means the child is not yet in school. The number of
+            ' years until first grade comes from the age in school years, with April 1 as the cut-off.
+            If child_edu_tbl2(0).sch_status_mno = "" Or child_edu_tbl2(0).sch_status_mno = "幼稚園" Then
                 Dim nenmei As Double
                 ' With no birthday, nenmei starts at 0, so first grade lands 7 or 8 years out.
                 If fam_stru_tbl(0).Isfam_birthdayNull() = False Then
