@@ -43,23 +43,24 @@ Partial Public Class Form1
 
         Dim eduDT As edu_mstDataTable = Edu_mstTableAdapter.GetData(ele_na)
 
+        Dim ele_total As Double
+        Double.TryParse(chi_edu_ele_school_val3.Text, ele_total)
         ' With no master row, only the save above happens: no amounts or totals are recomputed.
         If eduDT.Rows.Count > 0 Then
             If child_edu_tbl3DT(0).sch_status_mno = "小学校" Then
                 If child_edu_tbl3DT(0).sch_status_grade <> 1 Then
                     ' Past first grade, the entered amount is spread evenly over the current and
                     ' remaining years, rounded up. For example, 300000 with school_age 6 at grade
-                    ' 4 divides by 3, giving 100000 a year. Non-numeric text in the box throws on
-                    ' conversion.
-                    ele1_school_val = Math.Ceiling(chi_edu_ele_school_val3.Text / (eduDT(0).school_age - child_edu_tbl3DT(0).sch_status_grade + 1))
+                    ' 4 divides by 3, giving 100000 a year.
+                    ele1_school_val = Math.Ceiling(ele_total / (eduDT(0).school_age - child_edu_tbl3DT(0).sch_status_grade + 1))
                     ele2_school_val = ele1_school_val
                 Else
                     ' Weights the first year against the later years. For example, first 150, next
                     ' 100 and school_age 6 give 650. An entry of 650000 then splits into 150000
                     ' for the first year and 100000 for each later year.
                     all_school_val = eduDT(0).first_year_money + eduDT(0).next_year_money * (eduDT(0).school_age - 1)
-                    ele1_school_val = Math.Ceiling(chi_edu_ele_school_val3.Text * eduDT(0).first_year_money / all_school_val)
-                    ele2_school_val = Math.Ceiling(chi_edu_ele_school_val3.Text * eduDT(0).next_year_money / all_school_val)
+                    ele1_school_val = Math.Ceiling(ele_total * eduDT(0).first_year_money / all_school_val)
+                    ele2_school_val = Math.Ceiling(ele_total * eduDT(0).next_year_money / all_school_val)
                 End If
             ElseIf child_edu_tbl3DT(0).sch_status_mno = "大学" Or child_edu_tbl3DT(0).sch_status_mno = "高校" Or child_edu_tbl3DT(0).sch_status_mno = "中学校" Then
                 ' A child already past elementary school gets no elementary cost.
@@ -70,8 +71,8 @@ Partial Public Class Form1
                 ' Any other status, including not yet in school, uses the same first-year and
                 ' later-year split as first grade.
                 all_school_val = eduDT(0).first_year_money + eduDT(0).next_year_money * (eduDT(0).school_age - 1)
-                ele1_school_val = Math.Ceiling(chi_edu_ele_school_val3.Text * eduDT(0).first_year_money / all_school_val)
-                ele2_school_val = Math.Ceiling(chi_edu_ele_school_val3.Text * eduDT(0).next_year_money / all_school_val)
+                ele1_school_val = Math.Ceiling(ele_total * eduDT(0).first_year_money / all_school_val)
+                ele2_school_val = Math.Ceiling(ele_total * eduDT(0).next_year_money / all_school_val)
             End If
             ' p counts years from the base year. A year's projected value is (1 + rate/100)^p
             ' times its amount, so the current grade stays unprojected. For example, at rate 2 and
