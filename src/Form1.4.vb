@@ -11,8 +11,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Runs after the elementary tuition box is validated. It splits that total into six yearly
     ''' fees, inflates each fee, stores both sets, refreshes the child's totals and recalculates all
-    ''' education costs. The box text is used in arithmetic through implicit conversion, so empty or
-    ''' non-numeric input throws.
+    ''' education costs.
     ''' </summary>
     Private Sub chi_edu_ele_school_val4_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles chi_edu_ele_school_val4.Validated
 
@@ -56,6 +55,8 @@ Partial Public Class Form1
         kindgv = "小学校" + child_edu_tbl4Data(0).ele_school_mno
         edu_mstData = Edu_mstTableAdapter.GetData(kindgv)
 
+        Dim ele_total As Double
+        Double.TryParse(chi_edu_ele_school_val4.Text, ele_total)
         ' With no master row for this school kind, nothing is recalculated after the save.
         If edu_mstData.Rows.Count > 0 Then
 
@@ -66,7 +67,7 @@ Partial Public Class Form1
                     ' A child already past grade 1 gets the tuition spread evenly over the
                     ' remaining years, rounded up. Example: school_age 6, grade 4 and tuition
                     ' 300000 give 300000 / 3 = 100000 a year.
-                    ave1 = Math.Ceiling(chi_edu_ele_school_val4.Text / (edu_mstData(0).school_age - child_edu_tbl4Data(0).sch_status_grade + 1))
+                    ave1 = Math.Ceiling(ele_total / (edu_mstData(0).school_age - child_edu_tbl4Data(0).sch_status_grade + 1))
                     ave2 = ave1
                 Else
 
@@ -75,8 +76,8 @@ Partial Public Class Form1
                     ' and ave2 96000, which add back to 600000.
                     all_val_1 = edu_mstData(0).first_year_money + edu_mstData(0).next_year_money * (edu_mstData(0).school_age - 1)
 
-                    ave1 = Math.Ceiling(chi_edu_ele_school_val4.Text * edu_mstData(0).first_year_money / all_val_1)
-                    ave2 = Math.Ceiling(chi_edu_ele_school_val4.Text * edu_mstData(0).next_year_money / all_val_1)
+                    ave1 = Math.Ceiling(ele_total * edu_mstData(0).first_year_money / all_val_1)
+                    ave2 = Math.Ceiling(ele_total * edu_mstData(0).next_year_money / all_val_1)
                 End If
             ElseIf child_edu_tbl4Data(0).sch_status_mno = "大学" Or child_edu_tbl4Data(0).sch_status_mno = "高校" Or child_edu_tbl4Data(0).sch_status_mno = "中学校" Then
                 ' Children already past elementary school have no elementary fees left.
@@ -85,8 +86,8 @@ Partial Public Class Form1
             Else
                 all_val_1 = edu_mstData(0).first_year_money + edu_mstData(0).next_year_money * (edu_mstData(0).school_age - 1)
 
-                ave1 = Math.Ceiling(chi_edu_ele_school_val4.Text * edu_mstData(0).first_year_money / all_val_1)
-                ave2 = Math.Ceiling(chi_edu_ele_school_val4.Text * edu_mstData(0).next_year_money / all_val_1)
+                ave1 = Math.Ceiling(ele_total * edu_mstData(0).first_year_money / all_val_1)
+                ave2 = Math.Ceiling(ele_total * edu_mstData(0).next_year_money / all_val_1)
             End If
 
             index_num = 0
@@ -210,7 +211,7 @@ Partial Public Class Form1
 
             ' For a child not yet in school, the first inflated year is pushed back by the years
             ' left until grade 1.
-            If child_edu_tbl4Data(0).sch_status_mno = "" Then
+            If child_edu_tbl4Data(0).sch_status_mno = "" Or child_edu_tbl4Data(0).sch_status_mno = "幼稚園" Then
                 'find next age index-------------------
 
                 If Not fam_stru_tblData(0).Isfam_birthdayNull Then
