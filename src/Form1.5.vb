@@ -64,6 +64,8 @@ Partial Public Class Form1
         schoolname = "小学校" + chieducash5.Item(0).ele_school_mno
         school_cashs = Me.Edu_mstTableAdapter.GetData(schoolname)
 
+        Dim ele_total As Double
+        Double.TryParse(chi_edu_ele_school_val5.Text, ele_total)
         ' With no tuition table row for this school, nothing below is recalculated or saved beyond
         ' the update above.
         If school_cashs.Rows.Count > 0 Then
@@ -71,9 +73,8 @@ Partial Public Class Form1
             If chieducash5.Item(0).sch_status_mno = "小学校" Then
                 If chieducash5.Item(0).sch_status_grade <> 1 Then
                     ' Every remaining year gets an equal share, rounded up. Example: total 600000,
-                    ' school_age 6, grade 3 leaves 4 years, so 150000 each. Text that is not
-                    ' numeric throws here.
-                    ele_money = Math.Ceiling(chi_edu_ele_school_val5.Text / CType(school_cashs.Item(0).school_age - chieducash5.Item(0).sch_status_grade + 1, Double))
+                    ' school_age 6, grade 3 leaves 4 years, so 150000 each.
+                    ele_money = Math.Ceiling(ele_total / CType(school_cashs.Item(0).school_age - chieducash5.Item(0).sch_status_grade + 1, Double))
                     uP_ele_money = ele_money
                 Else
                     ' Grade 1, or no school status yet: the typed total is split by the tuition
@@ -81,8 +82,8 @@ Partial Public Class Form1
                     ' gives 800000; a total of 1600000 becomes 600000 for the first year and
                     ' 200000 for each later year.
                     schoolmoney = CDbl(school_cashs.Item(0).first_year_money + (school_cashs.Item(0).next_year_money * (school_cashs.Item(0).school_age - 1)))
-                    ele_money = Math.Ceiling(chi_edu_ele_school_val5.Text * school_cashs.Item(0).first_year_money / schoolmoney)
-                    uP_ele_money = Math.Ceiling(chi_edu_ele_school_val5.Text * school_cashs.Item(0).next_year_money / schoolmoney)
+                    ele_money = Math.Ceiling(ele_total * school_cashs.Item(0).first_year_money / schoolmoney)
+                    uP_ele_money = Math.Ceiling(ele_total * school_cashs.Item(0).next_year_money / schoolmoney)
                 End If
             ElseIf chieducash5.Item(0).sch_status_mno = "大学" Or chieducash5.Item(0).sch_status_mno = "高校" Or chieducash5.Item(0).sch_status_mno = "中学校" Then
                 ' The child is past elementary school, so every yearly amount below comes out as
@@ -91,8 +92,8 @@ Partial Public Class Form1
                 uP_ele_money = ele_money
             Else
                 schoolmoney = CDbl(school_cashs.Item(0).first_year_money + (school_cashs.Item(0).next_year_money * (school_cashs.Item(0).school_age - 1)))
-                ele_money = Math.Ceiling(chi_edu_ele_school_val5.Text * school_cashs.Item(0).first_year_money / schoolmoney)
-                uP_ele_money = Math.Ceiling(chi_edu_ele_school_val5.Text * school_cashs.Item(0).next_year_money / schoolmoney)
+                ele_money = Math.Ceiling(ele_total * school_cashs.Item(0).first_year_money / schoolmoney)
+                uP_ele_money = Math.Ceiling(ele_total * school_cashs.Item(0).next_year_money / schoolmoney)
             End If
             '現在の年月の設定
             cash_ym = 0
