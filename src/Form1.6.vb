@@ -38,6 +38,8 @@ Partial Public Class Form1
 
 
         Dim ele1_fs As Double, ele2_fs As Double, ele3_fs As Double, ele4_fs As Double, ele5_fs As Double, ele6_fs As Double, ele6_val As Double, ele5_val As Double, ele4_val As Double, ele3_val As Double, ele2_val As Double, ele1_val As Double
+        Dim ele_total As Double
+        Double.TryParse(chi_edu_ele_school_val6.Text, ele_total)
         ' With no master row for this school, nothing is computed or saved and the labels keep
         ' their old values.
         If Edu_mstTable.Rows.Count > 0 Then
@@ -45,17 +47,16 @@ Partial Public Class Form1
                 If Child_edu_tbl6Table(0).sch_status_grade <> 1 Then
                     ' A pupil already past grade 1 gets the budget spread evenly over the
                     ' remaining years. For example, a 6-year school, grade 3 and 400000 give 4
-                    ' years of 100000 each. Ceiling rounds each share up, and non-numeric text
-                    ' fails the implicit conversion.
-                    ele_val_year = Math.Ceiling(chi_edu_ele_school_val6.Text / (Edu_mstTable(0).school_age - Child_edu_tbl6Table(0).sch_status_grade + 1))
+                    ' years of 100000 each. Ceiling rounds each share up.
+                    ele_val_year = Math.Ceiling(ele_total / (Edu_mstTable(0).school_age - Child_edu_tbl6Table(0).sch_status_grade + 1))
                     ele_val_year1 = ele_val_year
                 Else
                     ' Weighted split: with first_year_money 300, next_year_money 100 and
                     ' school_age 6 the weight is 800, so 800000 gives 300000 for year 1 and 100000
                     ' for each later year. Rounding up can make the sum exceed the budget.
                     ele_val_year2 = Edu_mstTable(0).first_year_money + Edu_mstTable(0).next_year_money * (Edu_mstTable(0).school_age - 1)
-                    ele_val_year = Math.Ceiling(chi_edu_ele_school_val6.Text * Edu_mstTable(0).first_year_money / ele_val_year2)
-                    ele_val_year1 = Math.Ceiling(chi_edu_ele_school_val6.Text * Edu_mstTable(0).next_year_money / ele_val_year2)
+                    ele_val_year = Math.Ceiling(ele_total * Edu_mstTable(0).first_year_money / ele_val_year2)
+                    ele_val_year1 = Math.Ceiling(ele_total * Edu_mstTable(0).next_year_money / ele_val_year2)
                 End If
             Else
                 ' A child already past elementary school gets no elementary cost.
@@ -64,8 +65,8 @@ Partial Public Class Form1
                     ele_val_year1 = ele_val_year
                 Else
                     ele_val_year2 = Edu_mstTable(0).first_year_money + Edu_mstTable(0).next_year_money * (Edu_mstTable(0).school_age - 1)
-                    ele_val_year = Math.Ceiling(chi_edu_ele_school_val6.Text * Edu_mstTable(0).first_year_money / ele_val_year2)
-                    ele_val_year1 = Math.Ceiling(chi_edu_ele_school_val6.Text * Edu_mstTable(0).next_year_money / ele_val_year2)
+                    ele_val_year = Math.Ceiling(ele_total * Edu_mstTable(0).first_year_money / ele_val_year2)
+                    ele_val_year1 = Math.Ceiling(ele_total * Edu_mstTable(0).next_year_money / ele_val_year2)
                 End If
 
             End If
