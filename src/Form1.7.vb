@@ -53,6 +53,8 @@ Partial Public Class Form1
         oDt_edu_mst = Edu_mstTableAdapter.GetData(wst_school)
         Dim ele1_val, ele2_val, ele3_val, ele4_val, ele5_val, ele6_val As Double
         Dim ele1_upval, ele2_upval, ele3_upval, ele4_upval, ele5_upval, ele6_upval As Double
+        Dim ele_total As Double
+        Double.TryParse(chi_edu_ele_school_val7.Text, ele_total)
         ' With no master row, nothing is computed, saved or refreshed.
         If oDt_edu_mst.Rows.Count > 0 Then
             If oDt_child_edu_tbl.Item(0).sch_status_mno = "小学校" And oDt_child_edu_tbl.Item(0).sch_status_grade <> 1 Then
@@ -60,7 +62,7 @@ Partial Public Class Form1
                 ' the current one. Example: school_age 6, grade 4, amount 300000 gives 3 years of
                 ' 100000. Ceiling rounds each year up, so the saved years can add up to slightly
                 ' more than the amount.
-                ele_school_val11 = Math.Ceiling(chi_edu_ele_school_val7.Text / (oDt_edu_mst.Item(0).school_age - oDt_child_edu_tbl.Item(0).sch_status_grade + 1))
+                ele_school_val11 = Math.Ceiling(ele_total / (oDt_edu_mst.Item(0).school_age - oDt_child_edu_tbl.Item(0).sch_status_grade + 1))
                 ele_school_val12 = ele_school_val11
             Else
                 If oDt_child_edu_tbl.Item(0).sch_status_grade = 1 And oDt_child_edu_tbl.Item(0).sch_status_mno = "小学校" Then
@@ -68,15 +70,15 @@ Partial Public Class Form1
                     ' later-year costs. Example: 150000 and 100000 over 6 years make 650000, so
                     ' 1300000 splits into 300000 for year one and 200000 for each other year.
                     sum = oDt_edu_mst.Item(0).first_year_money + (oDt_edu_mst.Item(0).next_year_money * (oDt_edu_mst.Item(0).school_age - 1))
-                    ele_school_val11 = Math.Ceiling(chi_edu_ele_school_val7.Text * oDt_edu_mst.Item(0).first_year_money / sum)
-                    ele_school_val12 = Math.Ceiling(chi_edu_ele_school_val7.Text * oDt_edu_mst.Item(0).next_year_money / sum)
+                    ele_school_val11 = Math.Ceiling(ele_total * oDt_edu_mst.Item(0).first_year_money / sum)
+                    ele_school_val12 = Math.Ceiling(ele_total * oDt_edu_mst.Item(0).next_year_money / sum)
                 ElseIf oDt_child_edu_tbl.Item(0).sch_status_mno = "大学" Or oDt_child_edu_tbl.Item(0).sch_status_mno = "高校" Or oDt_child_edu_tbl.Item(0).sch_status_mno = "中学校" Then
                     ele_school_val11 = 0
                     ele_school_val12 = ele_school_val11
                 Else
                     sum = oDt_edu_mst.Item(0).first_year_money + (oDt_edu_mst.Item(0).next_year_money * (oDt_edu_mst.Item(0).school_age - 1))
-                    ele_school_val11 = Math.Ceiling(chi_edu_ele_school_val7.Text * oDt_edu_mst.Item(0).first_year_money / sum)
-                    ele_school_val12 = Math.Ceiling(chi_edu_ele_school_val7.Text * oDt_edu_mst.Item(0).next_year_money / sum)
+                    ele_school_val11 = Math.Ceiling(ele_total * oDt_edu_mst.Item(0).first_year_money / sum)
+                    ele_school_val12 = Math.Ceiling(ele_total * oDt_edu_mst.Item(0).next_year_money / sum)
                 End If
             End If
             ' ck counts years after the base year. The current grade is not escalated, and each
