@@ -51,6 +51,8 @@ Partial Public Class Form1
         Dim first_year_money_ju, next_year_money_ju, year_money_goukei As Double
         Dim ele6_val, ele5_val, ele4_val, ele3_val, ele2_val, ele1_val As Double
         Dim ele6_upval, ele5_upval, ele4_upval, ele3_upval, ele2_upval, ele1_upval As Double
+        Dim ele_total As Double
+        Double.TryParse(chi_edu_ele_school_val8.Text, ele_total)
         ' With no master row, nothing after the save runs, so the stored yearly values and totals
         ' stay as they were.
         If edu_mst_DataTable.Rows.Count > 0 Then
@@ -60,7 +62,7 @@ Partial Public Class Form1
                     ' counting the current one. With school_age 6 and grade 4 that is 3 years, so
                     ' 300000 becomes 100000 a year. Math.Ceiling rounds each year up, so the years
                     ' can add up to slightly more than the entered total.
-                    first_year_money_ju = Math.Ceiling(CType(chi_edu_ele_school_val8.Text, Double) / Convert.ToDouble(edu_mst_DataTable(0).school_age - child_edu_tbl8_DataTable(0).sch_status_grade + 1))
+                    first_year_money_ju = Math.Ceiling(ele_total / Convert.ToDouble(edu_mst_DataTable(0).school_age - child_edu_tbl8_DataTable(0).sch_status_grade + 1))
                     next_year_money_ju = first_year_money_ju
                 Else
                     ' Grade 1 splits the total in the master's ratio of first-year to later-year
@@ -68,8 +70,8 @@ Partial Public Class Form1
                     ' weights sum to 650, so a total of 650000 gives 150000 for year 1 and 100000
                     ' for each later year.
                     year_money_goukei = Convert.ToDouble(edu_mst_DataTable(0).first_year_money + edu_mst_DataTable(0).next_year_money * (edu_mst_DataTable(0).school_age - 1))
-                    first_year_money_ju = Math.Ceiling(CType(chi_edu_ele_school_val8.Text, Double) * Convert.ToDouble(edu_mst_DataTable(0).first_year_money) / year_money_goukei)
-                    next_year_money_ju = Math.Ceiling(CType(chi_edu_ele_school_val8.Text, Double) * Convert.ToDouble(edu_mst_DataTable(0).next_year_money) / year_money_goukei)
+                    first_year_money_ju = Math.Ceiling(ele_total * Convert.ToDouble(edu_mst_DataTable(0).first_year_money) / year_money_goukei)
+                    next_year_money_ju = Math.Ceiling(ele_total * Convert.ToDouble(edu_mst_DataTable(0).next_year_money) / year_money_goukei)
                 End If
             ElseIf child_edu_tbl8_DataTable(0).sch_status_mno = "大学" Or child_edu_tbl8_DataTable(0).sch_status_mno = "高校" Or child_edu_tbl8_DataTable(0).sch_status_mno = "中学校" Then
                 ' A child already in a later school owes nothing for elementary school, so every
@@ -80,8 +82,8 @@ Partial Public Class Form1
                 ' Any other status, including empty, uses the same first-year weighting as grade
                 ' 1, because the child will start from year 1.
                 year_money_goukei = Convert.ToDouble(edu_mst_DataTable(0).first_year_money + edu_mst_DataTable(0).next_year_money * (edu_mst_DataTable(0).school_age - 1))
-                first_year_money_ju = Math.Ceiling(CType(chi_edu_ele_school_val8.Text, Double) * Convert.ToDouble(edu_mst_DataTable(0).first_year_money) / year_money_goukei)
-                next_year_money_ju = Math.Ceiling(CType(chi_edu_ele_school_val8.Text, Double) * Convert.ToDouble(edu_mst_DataTable(0).next_year_money) / year_money_goukei)
+                first_year_money_ju = Math.Ceiling(ele_total * Convert.ToDouble(edu_mst_DataTable(0).first_year_money) / year_money_goukei)
+                next_year_money_ju = Math.Ceiling(ele_total * Convert.ToDouble(edu_mst_DataTable(0).next_year_money) / year_money_goukei)
             End If
 
             Dim ban_tmp As Double = 0
@@ -308,25 +310,27 @@ Partial Public Class Form1
         edu_mst_DataTable = Me.Edu_mstTableAdapter.GetData(select_edu_mst_command)
         Dim first_year_money_ju, next_year_money_ju, year_money_goukei As Double
         Dim mid3_val, mid2_val, mid1_val, mid3_upval, mid2_upval, mid1_upval As Double
+        Dim mid_total As Double
+        Double.TryParse(chi_edu_mid_school_val2.Text, mid_total)
         If edu_mst_DataTable.Rows.Count > 0 Then
             If child_edu_tbl2_DataTable(0).sch_status_mno = "中学校" Then
                 If child_edu_tbl2_DataTable(0).sch_status_grade <> 1 Then
                     ' With school_age 3 and grade 2, the total is split over 2 years, so 200000
                     ' becomes 100000 a year.
-                    first_year_money_ju = Math.Ceiling(CType(chi_edu_mid_school_val2.Text, Double) / Convert.ToDouble(edu_mst_DataTable(0).school_age - child_edu_tbl2_DataTable(0).sch_status_grade + 1))
+                    first_year_money_ju = Math.Ceiling(mid_total / Convert.ToDouble(edu_mst_DataTable(0).school_age - child_edu_tbl2_DataTable(0).sch_status_grade + 1))
                     next_year_money_ju = first_year_money_ju
                 Else
                     year_money_goukei = Convert.ToDouble(edu_mst_DataTable(0).first_year_money + edu_mst_DataTable(0).next_year_money * (edu_mst_DataTable(0).school_age - 1))
-                    first_year_money_ju = Math.Ceiling(CType(chi_edu_mid_school_val2.Text, Double) * Convert.ToDouble(edu_mst_DataTable(0).first_year_money) / year_money_goukei)
-                    next_year_money_ju = Math.Ceiling(CType(chi_edu_mid_school_val2.Text, Double) * Convert.ToDouble(edu_mst_DataTable(0).next_year_money) / year_money_goukei)
+                    first_year_money_ju = Math.Ceiling(mid_total * Convert.ToDouble(edu_mst_DataTable(0).first_year_money) / year_money_goukei)
+                    next_year_money_ju = Math.Ceiling(mid_total * Convert.ToDouble(edu_mst_DataTable(0).next_year_money) / year_money_goukei)
                 End If
             ElseIf child_edu_tbl2_DataTable(0).sch_status_mno = "大学" Or child_edu_tbl2_DataTable(0).sch_status_mno = "高校" Then
                 first_year_money_ju = 0
                 next_year_money_ju = first_year_money_ju
             Else
                 year_money_goukei = Convert.ToDouble(edu_mst_DataTable(0).first_year_money + edu_mst_DataTable(0).next_year_money * (edu_mst_DataTable(0).school_age - 1))
-                first_year_money_ju = Math.Ceiling(CType(chi_edu_mid_school_val2.Text, Double) * Convert.ToDouble(edu_mst_DataTable(0).first_year_money) / year_money_goukei)
-                next_year_money_ju = Math.Ceiling(CType(chi_edu_mid_school_val2.Text, Double) * Convert.ToDouble(edu_mst_DataTable(0).next_year_money) / year_money_goukei)
+                first_year_money_ju = Math.Ceiling(mid_total * Convert.ToDouble(edu_mst_DataTable(0).first_year_money) / year_money_goukei)
+                next_year_money_ju = Math.Ceiling(mid_total * Convert.ToDouble(edu_mst_DataTable(0).next_year_money) / year_money_goukei)
             End If
             Dim ban_tmp As Double = 0
             If child_edu_tbl2_DataTable(0).sch_status_grade = 3 Then
@@ -359,9 +363,9 @@ Partial Public Class Form1
                 mid3_val = next_year_money_ju
                 mid3_upval = Math.Pow(Convert.ToDouble(1 + education_up_per / 100), ban_tmp) * next_year_money_ju
             End If
-            ' A child not yet in school, or still in elementary school, gets the years-until-entry
-            ' exponent. It overwrites whatever the grade blocks above wrote.
-            If child_edu_tbl2_DataTable(0).sch_status_mno = "" Or child_edu_tbl2_DataTable(0).sch_status_mno = "小学校" Then
+            ' A child not yet in school, in kindergarten or still in elementary school gets the
+            ' years-until-entry exponent. It overwrites whatever the grade blocks above wrote.
+            If child_edu_tbl2_DataTable(0).sch_status_mno = "" Or child_edu_tbl2_DataTable(0).sch_status_mno = "幼稚園" Or child_edu_tbl2_DataTable(0).sch_status_mno = "小学校" Then
                 Dim gap_month As Double
                 If fam_stru_tblDataTable(0).Isfam_birthdayNull = False Then
                     Dim fam_birthday As String = fam_stru_tblDataTable(0).fam_birthday '1971/9/19
