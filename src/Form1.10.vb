@@ -61,16 +61,17 @@ Partial Public Class Form1
 
         Dim insidecount As Double
 
+        Dim mid_total As Double
+        Double.TryParse(Me.chi_edu_mid_school_val5.Text, mid_total)
         If mid_school_tbl.Rows.Count > 0 Then
             ' For a child already in middle school past the first year, the entered amount is
             ' spread evenly over the remaining years and rounded up. For example, a three-year
-            ' school in grade 2 turns 100000 into 50000 per year. The text box is converted
-            ' implicitly, so empty or non-numeric text throws.
+            ' school in grade 2 turns 100000 into 50000 per year.
             If child_edu_tbl(0).sch_status_mno = "中学校" Then
                 ' 年中行事sNo.32
                 If child_edu_tbl(0).sch_status_grade <> 1 Then
                     ' 進学年次子供がi次年以降の額×（（学校年限－進学年次子供）＋1）
-                    year_val = Math.Ceiling(Me.chi_edu_mid_school_val5.Text / (mid_school_tbl(0).school_age - child_edu_tbl(0).sch_status_grade + 1))
+                    year_val = Math.Ceiling(mid_total / (mid_school_tbl(0).school_age - child_edu_tbl(0).sch_status_grade + 1))
                     next_year_val = year_val
                 Else
                     ' In the first year, the amount is split in proportion to the master's
@@ -79,8 +80,8 @@ Partial Public Class Form1
                     ' later year. Each share is rounded up, so the years can add up to more than
                     ' the input.
                     total_money = mid_school_tbl(0).first_year_money + mid_school_tbl(0).next_year_money * (mid_school_tbl(0).school_age - 1)
-                    year_val = Math.Ceiling(Me.chi_edu_mid_school_val5.Text * mid_school_tbl(0).first_year_money / total_money)
-                    next_year_val = Math.Ceiling(Me.chi_edu_mid_school_val5.Text * mid_school_tbl(0).next_year_money / total_money)
+                    year_val = Math.Ceiling(mid_total * mid_school_tbl(0).first_year_money / total_money)
+                    next_year_val = Math.Ceiling(mid_total * mid_school_tbl(0).next_year_money / total_money)
                 End If
             ElseIf child_edu_tbl(0).sch_status_mno = "大学" Or child_edu_tbl(0).sch_status_mno = "高校" Then
                 ' A child past middle school has nothing left to pay there, so every yearly value
@@ -91,8 +92,8 @@ Partial Public Class Form1
                 ' A child not yet in middle school gets the same proportional split as the
                 ' first-year case.
                 total_money = mid_school_tbl(0).first_year_money + mid_school_tbl(0).next_year_money * (mid_school_tbl(0).school_age - 1)
-                year_val = Math.Ceiling(Me.chi_edu_mid_school_val5.Text * mid_school_tbl(0).first_year_money / total_money)
-                next_year_val = Math.Ceiling(Me.chi_edu_mid_school_val5.Text * mid_school_tbl(0).next_year_money / total_money)
+                year_val = Math.Ceiling(mid_total * mid_school_tbl(0).first_year_money / total_money)
+                next_year_val = Math.Ceiling(mid_total * mid_school_tbl(0).next_year_money / total_money)
             End If
             '年次を計算
             '2009/10/29 No.184　修正　開始　-------------------------
@@ -138,7 +139,7 @@ Partial Public Class Form1
             End If
             ' For a child not yet in middle school, the exponent starts at the number of years
             ' until entry, so each year is inflated from the base date onward.
-            If child_edu_tbl(0).sch_status_mno = "" Or child_edu_tbl(0).sch_status_mno = "小学校" Then
+            If child_edu_tbl(0).sch_status_mno = "" Or child_edu_tbl(0).sch_status_mno = "幼稚園" Or child_edu_tbl(0).sch_status_mno = "小学校" Then
                 Dim final_month As String
                 Dim last_year As Double
                 ' If no birthday is recorded, last_year stays 0, so the first exponent becomes 13
@@ -254,25 +255,27 @@ Partial Public Class Form1
 
         Dim insidecount As Double
 
+        Dim mid_total As Double
+        Double.TryParse(Me.chi_edu_mid_school_val6.Text, mid_total)
         If mid_school_tbl.Rows.Count > 0 Then
             If child_edu_tbl(0).sch_status_mno = "中学校" Then
                 ' 年中行事sNo.32
                 If child_edu_tbl(0).sch_status_grade <> 1 Then
                     ' 進学年次子供がi次年以降の額×（（学校年限－進学年次子供）＋1）
-                    year_val = Math.Ceiling(Me.chi_edu_mid_school_val6.Text / (mid_school_tbl(0).school_age - child_edu_tbl(0).sch_status_grade + 1))
+                    year_val = Math.Ceiling(mid_total / (mid_school_tbl(0).school_age - child_edu_tbl(0).sch_status_grade + 1))
                     next_year_val = year_val
                 Else
                     total_money = mid_school_tbl(0).first_year_money + mid_school_tbl(0).next_year_money * (mid_school_tbl(0).school_age - 1)
-                    year_val = Math.Ceiling(Me.chi_edu_mid_school_val6.Text * mid_school_tbl(0).first_year_money / total_money)
-                    next_year_val = Math.Ceiling(Me.chi_edu_mid_school_val6.Text * mid_school_tbl(0).next_year_money / total_money)
+                    year_val = Math.Ceiling(mid_total * mid_school_tbl(0).first_year_money / total_money)
+                    next_year_val = Math.Ceiling(mid_total * mid_school_tbl(0).next_year_money / total_money)
                 End If
             ElseIf child_edu_tbl(0).sch_status_mno = "大学" Or child_edu_tbl(0).sch_status_mno = "高校" Then
                 year_val = 0.0
                 next_year_val = 0.0
             Else
                 total_money = mid_school_tbl(0).first_year_money + mid_school_tbl(0).next_year_money * (mid_school_tbl(0).school_age - 1)
-                year_val = Math.Ceiling(Me.chi_edu_mid_school_val6.Text * mid_school_tbl(0).first_year_money / total_money)
-                next_year_val = Math.Ceiling(Me.chi_edu_mid_school_val6.Text * mid_school_tbl(0).next_year_money / total_money)
+                year_val = Math.Ceiling(mid_total * mid_school_tbl(0).first_year_money / total_money)
+                next_year_val = Math.Ceiling(mid_total * mid_school_tbl(0).next_year_money / total_money)
             End If
             '年次を計算
             '2009/10/29 No.184　修正　開始　-------------------------
@@ -310,7 +313,7 @@ Partial Public Class Form1
                 upgradeto6third = next_year_val
                 upgradeto12third = next_year_val * (1 + education_up_per / 100) ^ insidecount
             End If
-            If child_edu_tbl(0).sch_status_mno = "" Or child_edu_tbl(0).sch_status_mno = "小学校" Then
+            If child_edu_tbl(0).sch_status_mno = "" Or child_edu_tbl(0).sch_status_mno = "幼稚園" Or child_edu_tbl(0).sch_status_mno = "小学校" Then
                 Dim final_month As String
                 Dim last_year As Double
                 If fam_struc_tbl(0).Isfam_birthdayNull() = False Then
