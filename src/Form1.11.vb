@@ -120,9 +120,9 @@ Partial Public Class Form1
                 kind4_val = (1 + (edu_per / 100)) ^ (max_loop_year_down) * first_year_risval1
             End If
 
-            ' A status that is empty or elementary school overrides the grade-based values above,
-            ' because inflation must start from the years still to go before middle school.
-            If child_edu_tbl(0).sch_status_mno = "" Or child_edu_tbl(0).sch_status_mno = "小学校" Then
+            ' A status that is empty, pre-school or elementary school overrides the grade-based values
+            ' above, because inflation must start from the years still to go before middle school.
+            If child_edu_tbl(0).sch_status_mno = "" Or child_edu_tbl(0).sch_status_mno = "幼稚園" Or child_edu_tbl(0).sch_status_mno = "小学校" Then
                 Dim this_year As Double
                 If Not fam_strus(0).Isfam_birthdayNull Then
                     Dim birthday As String = fam_strus(0).fam_birthday
@@ -282,7 +282,7 @@ Partial Public Class Form1
                 kind4_val = (1 + (edu_per / 100)) ^ (max_loop_year_down) * first_year_risval1
             End If
 
-            If child_edu_tbl(0).sch_status_mno = "" Or child_edu_tbl(0).sch_status_mno = "小学校" Then
+            If child_edu_tbl(0).sch_status_mno = "" Or child_edu_tbl(0).sch_status_mno = "幼稚園" Or child_edu_tbl(0).sch_status_mno = "小学校" Then
                 Dim this_year As Double
                 If Not fam_strus(0).Isfam_birthdayNull Then
                     Dim birthday As String = fam_strus(0).fam_birthday
