@@ -145,7 +145,7 @@ Partial Public Class Form1
 
             ' Children not yet in high school use this block, which replaces any values set by the
             ' grade blocks above. The increase starts only from the year they reach high school.
-            If CType(cep_tbl.Rows(0), moneyDataSet.child_edu_tbl1Row).sch_status_mno = "" Or CType(cep_tbl.Rows(0), moneyDataSet.child_edu_tbl1Row).sch_status_mno = "小学校" Or CType(cep_tbl.Rows(0), moneyDataSet.child_edu_tbl1Row).sch_status_mno = "中学校" Then
+            If CType(cep_tbl.Rows(0), moneyDataSet.child_edu_tbl1Row).sch_status_mno = "" Or CType(cep_tbl.Rows(0), moneyDataSet.child_edu_tbl1Row).sch_status_mno = "幼稚園" Or CType(cep_tbl.Rows(0), moneyDataSet.child_edu_tbl1Row).sch_status_mno = "小学校" Or CType(cep_tbl.Rows(0), moneyDataSet.child_edu_tbl1Row).sch_status_mno = "中学校" Then
 
                 Dim base_month As Double
                 If CType(fam_str_tbl.Rows(0), moneyDataSet.fam_stru_tblRow).Isfam_birthdayNull= False Then
