@@ -26,14 +26,15 @@ Partial Public Class Form1
         Dim out_val1y1, out_val1y2, out_val1y3, out_val2y1, out_val2y2, out_val2y3, all_val, all_upval As Double
         Dim a, cnt As Double
         Dim temp5_dt As MoneyDataSet.child_edu_tblDataTable
+        Dim high_total As Double
+        Double.TryParse(chi_edu_high_school_val2.Text, high_total)
         If temp4_dt.Rows.Count > 0 Then
             If temp1_dt(0).sch_status_mno = "高校" Then
                 If temp1_dt(0).sch_status_grade <> 1 Then
                     ' The child is past year one, so the input is spread evenly over the years
                     ' left, school_age - grade + 1. Example: 900,000 in grade 2 of a 3-year school
-                    ' gives 450,000 for each of the two years. The text is converted implicitly,
-                    ' so empty or non-numeric input throws.
-                    out_val1 = Math.Ceiling(chi_edu_high_school_val2.Text / Convert.ToDouble(temp4_dt(0).school_age - temp1_dt(0).sch_status_grade + 1))
+                    ' gives 450,000 for each of the two years.
+                    out_val1 = Math.Ceiling(high_total / Convert.ToDouble(temp4_dt(0).school_age - temp1_dt(0).sch_status_grade + 1))
                     out_val2 = out_val1
                 Else
                     ' Splits the entered total in proportion to the master's year-one and
@@ -42,8 +43,8 @@ Partial Public Class Form1
                     ' 400,000 for each later year. Ceiling can make the yearly amounts add up to
                     ' slightly more than the input.
                     sum = temp4_dt(0).first_year_money + temp4_dt(0).next_year_money * (temp4_dt(0).school_age - 1)
-                    out_val1 = Math.Ceiling(chi_edu_high_school_val2.Text * temp4_dt(0).first_year_money / sum)
-                    out_val2 = Math.Ceiling(chi_edu_high_school_val2.Text * temp4_dt(0).next_year_money / sum)
+                    out_val1 = Math.Ceiling(high_total * temp4_dt(0).first_year_money / sum)
+                    out_val2 = Math.Ceiling(high_total * temp4_dt(0).next_year_money / sum)
                 End If
             ElseIf temp1_dt(0).sch_status_mno = "大学" Then
                 ' A child at university has finished high school, so every yearly amount stays 0.
@@ -51,8 +52,8 @@ Partial Public Class Form1
                 out_val2 = out_val1
             Else
                 sum = temp4_dt(0).first_year_money + temp4_dt(0).next_year_money * (temp4_dt(0).school_age - 1)
-                out_val1 = Math.Ceiling(chi_edu_high_school_val2.Text * temp4_dt(0).first_year_money / sum)
-                out_val2 = Math.Ceiling(chi_edu_high_school_val2.Text * temp4_dt(0).next_year_money / sum)
+                out_val1 = Math.Ceiling(high_total * temp4_dt(0).first_year_money / sum)
+                out_val2 = Math.Ceiling(high_total * temp4_dt(0).next_year_money / sum)
             End If
 
             ' The exponent starts at 0, so the current school year gets no increase and each later
@@ -157,23 +158,25 @@ Partial Public Class Form1
         Dim out_val1y1, out_val1y2, out_val1y3, out_val2y1, out_val2y2, out_val2y3, all_val, all_upval As Double
         Dim a, cnt As Double
         Dim temp5_dt As MoneyDataSet.child_edu_tblDataTable
+        Dim high_total As Double
+        Double.TryParse(chi_edu_high_school_val3.Text, high_total)
         If temp4_dt.Rows.Count > 0 Then
             If temp1_dt(0).sch_status_mno = "高校" Then
                 If temp1_dt(0).sch_status_grade <> 1 Then
-                    out_val1 = Math.Ceiling(chi_edu_high_school_val3.Text / Convert.ToDouble(temp4_dt(0).school_age - temp1_dt(0).sch_status_grade + 1))
+                    out_val1 = Math.Ceiling(high_total / Convert.ToDouble(temp4_dt(0).school_age - temp1_dt(0).sch_status_grade + 1))
                     out_val2 = out_val1
                 Else
                     sum = temp4_dt(0).first_year_money + temp4_dt(0).next_year_money * (temp4_dt(0).school_age - 1)
-                    out_val1 = Math.Ceiling(chi_edu_high_school_val3.Text * temp4_dt(0).first_year_money / sum)
-                    out_val2 = Math.Ceiling(chi_edu_high_school_val3.Text * temp4_dt(0).next_year_money / sum)
+                    out_val1 = Math.Ceiling(high_total * temp4_dt(0).first_year_money / sum)
+                    out_val2 = Math.Ceiling(high_total * temp4_dt(0).next_year_money / sum)
                 End If
             ElseIf temp1_dt(0).sch_status_mno = "大学" Then
                 out_val1 = 0
                 out_val2 = out_val1
             Else
                 sum = temp4_dt(0).first_year_money + temp4_dt(0).next_year_money * (temp4_dt(0).school_age - 1)
-                out_val1 = Math.Ceiling(chi_edu_high_school_val3.Text * temp4_dt(0).first_year_money / sum)
-                out_val2 = Math.Ceiling(chi_edu_high_school_val3.Text * temp4_dt(0).next_year_money / sum)
+                out_val1 = Math.Ceiling(high_total * temp4_dt(0).first_year_money / sum)
+                out_val2 = Math.Ceiling(high_total * temp4_dt(0).next_year_money / sum)
             End If
 
             temp_val = 0
