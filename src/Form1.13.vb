@@ -172,7 +172,7 @@ Partial Public Class Form1
             Dim sch_up As Double
             ' This block runs after the grade blocks, so for these statuses it overwrites every
             ' yearly and risen amount set above.
-            If (icry(0).sch_status_mno = "" Or icry(0).sch_status_mno = "小学校" Or icry(0).sch_status_mno = "中学校") Then
+            If (icry(0).sch_status_mno = "" Or icry(0).sch_status_mno = "幼稚園" Or icry(0).sch_status_mno = "小学校" Or icry(0).sch_status_mno = "中学校") Then
 
                 ' With no birthday, sch_up stays 0, so the rise starts from year 16 or 17.
                 If (fam_child(0).Isfam_birthdayNull = False) Then
@@ -427,7 +427,7 @@ Partial Public Class Form1
             Dim sch_up As Double
             ' This overrides the grade-block results for these statuses, using the same
             ' school-year rules as for the fourth child.
-            If (icry(0).sch_status_mno = "" Or icry(0).sch_status_mno = "小学校" Or icry(0).sch_status_mno = "中学校") Then
+            If (icry(0).sch_status_mno = "" Or icry(0).sch_status_mno = "幼稚園" Or icry(0).sch_status_mno = "小学校" Or icry(0).sch_status_mno = "中学校") Then
 
                 If (fam_child(0).Isfam_birthdayNull = False) Then
                     Dim fam_birthday As String
