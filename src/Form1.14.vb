@@ -109,7 +109,7 @@ Partial Public Class Form1
 
             ' For children not yet in high school, growth starts at the number of years until
             ' high-school entry, not at 0.
-            If tb6(0).sch_status_mno = "" Or tb6(0).sch_status_mno = "小学校" Or tb6(0).sch_status_mno = "中学校" Then
+            If tb6(0).sch_status_mno = "" Or tb6(0).sch_status_mno = "幼稚園" Or tb6(0).sch_status_mno = "小学校" Or tb6(0).sch_status_mno = "中学校" Then
                 Dim tsg As Double
                 ' A birth on or before April 1 counts one school year older. With no birthday, tsg
                 ' starts at 0, so the exponent is 16, or 17 after the base-date adjustment.
@@ -264,7 +264,7 @@ Partial Public Class Form1
                 hs6 = (1 + edu_up_per / 100) ^ col1 * val2
             End If
 
-            If tb7(0).sch_status_mno = "" Or tb7(0).sch_status_mno = "小学校" Or tb7(0).sch_status_mno = "中学校" Then
+            If tb7(0).sch_status_mno = "" Or tb7(0).sch_status_mno = "幼稚園" Or tb7(0).sch_status_mno = "小学校" Or tb7(0).sch_status_mno = "中学校" Then
                 Dim tsg As Double
                 If Not fam_stru(0).Isfam_birthdayNull Then
                     Dim bday1 = fam_stru(0).fam_birthday
