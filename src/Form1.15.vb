@@ -33,6 +33,8 @@ Partial Public Class Form1
 
         Dim kk As String = "高校" & data_child_edu_tbl8(0).high_school_mno
         Dim data_edu_mst = Edu_mstTableAdapter.GetData(kk)
+        Dim high_total As Double
+        Double.TryParse(chi_edu_high_school_val8.Text, high_total)
         ' With no master row for this high-school kind, nothing is saved and the household total
         ' is not recalculated.
         If data_edu_mst.Rows.Count > 0 Then
@@ -46,7 +48,7 @@ Partial Public Class Form1
                     ' Already past the first year, the amount is split evenly over the years left,
                     ' rounded up. For example, with school_age 3 and grade 2, 100000 becomes 50000
                     ' per year.
-                    t_h_s1 = Math.Ceiling(chi_edu_high_school_val8.Text / (data_edu_mst(0).school_age - data_child_edu_tbl8(0).sch_status_grade + 1))
+                    t_h_s1 = Math.Ceiling(high_total / (data_edu_mst(0).school_age - data_child_edu_tbl8(0).sch_status_grade + 1))
                     t_h_s2 = t_h_s1
 
                 Else
@@ -55,8 +57,8 @@ Partial Public Class Form1
                     ' later year.
                     Dim k4 As Double = data_edu_mst(0).first_year_money + data_edu_mst(0).next_year_money * (data_edu_mst(0).school_age - 1)
 
-                    t_h_s1 = Math.Ceiling(chi_edu_high_school_val8.Text * data_edu_mst(0).first_year_money / k4)
-                    t_h_s2 = Math.Ceiling(chi_edu_high_school_val8.Text * data_edu_mst(0).next_year_money / k4)
+                    t_h_s1 = Math.Ceiling(high_total * data_edu_mst(0).first_year_money / k4)
+                    t_h_s2 = Math.Ceiling(high_total * data_edu_mst(0).next_year_money / k4)
                 End If
             ElseIf data_child_edu_tbl8(0).sch_status_mno = "大学" Then
                 ' High school is already finished, so every year is zero.
@@ -65,8 +67,8 @@ Partial Public Class Form1
             Else
                 Dim k4 As Double = data_edu_mst(0).first_year_money + data_edu_mst(0).next_year_money * (data_edu_mst(0).school_age - 1)
 
-                t_h_s1 = Math.Ceiling(chi_edu_high_school_val8.Text * data_edu_mst(0).first_year_money / k4)
-                t_h_s2 = Math.Ceiling(chi_edu_high_school_val8.Text * data_edu_mst(0).next_year_money / k4)
+                t_h_s1 = Math.Ceiling(high_total * data_edu_mst(0).first_year_money / k4)
+                t_h_s2 = Math.Ceiling(high_total * data_edu_mst(0).next_year_money / k4)
 
             End If
 
@@ -110,7 +112,7 @@ Partial Public Class Form1
             End If
 
             ' Before high school, this block replaces any per-year values set above by grade.
-            If data_child_edu_tbl8(0).sch_status_mno = "" Or data_child_edu_tbl8(0).sch_status_mno = "小学校" Or data_child_edu_tbl8(0).sch_status_mno = "中学校" Then
+            If data_child_edu_tbl8(0).sch_status_mno = "" Or data_child_edu_tbl8(0).sch_status_mno = "幼稚園" Or data_child_edu_tbl8(0).sch_status_mno = "小学校" Or data_child_edu_tbl8(0).sch_status_mno = "中学校" Then
 
                 ' d_1 is the age at the base date on an April-to-March school year.
                 Dim d_1 As Double
