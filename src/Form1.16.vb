@@ -39,6 +39,8 @@ Partial Public Class Form1
             tb_s = "大学" & child2_dt(0).collenge_mno
         End If
         Dim edu_dt As moneyDataSet.edu_mstDataTable = Me.Edu_mstTableAdapter.GetData(tb_s)
+        Dim college_total As Double
+        Double.TryParse(chi_edu_college_school_val2.Text, college_total)
         ' With no edu_mst row nothing is recalculated, but the edit saved above stays saved.
         If edu_dt.Rows.Count > 0 Then
             ' "社会人" gives no university cost, so every slot saved below is 0.
@@ -51,7 +53,7 @@ Partial Public Class Form1
                 ' 1000000. If the grade exceeds school_age, both values stay 0.
                 If child2_dt(0).sch_status_grade <> 1 Then
                     If edu_dt(0).school_age >= child2_dt(0).sch_status_grade Then
-                        chal1_val = Math.Ceiling(CDbl(chi_edu_college_school_val2.Text) / (edu_dt(0).school_age - child2_dt(0).sch_status_grade + 1))
+                        chal1_val = Math.Ceiling(college_total / (edu_dt(0).school_age - child2_dt(0).sch_status_grade + 1))
                         chal2_val = chal1_val
                     End If
                 Else
@@ -62,15 +64,15 @@ Partial Public Class Form1
                         ' each year up can make the years sum a little above the total. If asum is
                         ' 0 the result is not a finite number, and CDec at the save throws.
                         asum = edu_dt(0).first_year_money + edu_dt(0).send_money + (edu_dt(0).next_year_money + edu_dt(0).send_money) * (edu_dt(0).school_age - 1)
-                        chal1_val = Math.Ceiling(CDbl(chi_edu_college_school_val2.Text) * (edu_dt(0).first_year_money + _
+                        chal1_val = Math.Ceiling(college_total * (edu_dt(0).first_year_money + _
                                     edu_dt(0).send_money) / asum)
-                        chal2_val = Math.Ceiling(CDbl(chi_edu_college_school_val2.Text) * (edu_dt(0).next_year_money + _
+                        chal2_val = Math.Ceiling(college_total * (edu_dt(0).next_year_money + _
                                     edu_dt(0).send_money) / asum)
                     Else
                         ' Same proportional split, without the boarding allowance.
                         asum = edu_dt(0).first_year_money + edu_dt(0).next_year_money * (edu_dt(0).school_age - 1)
-                        chal1_val = Math.Ceiling(CDbl(chi_edu_college_school_val2.Text) * (edu_dt(0).first_year_money) / asum)
-                        chal2_val = Math.Ceiling(CDbl(chi_edu_college_school_val2.Text) * (edu_dt(0).next_year_money) / asum)
+                        chal1_val = Math.Ceiling(college_total * (edu_dt(0).first_year_money) / asum)
+                        chal2_val = Math.Ceiling(college_total * (edu_dt(0).next_year_money) / asum)
                     End If
                 End If
             Else
@@ -78,14 +80,14 @@ Partial Public Class Form1
                 ' student applies.
                 If child2_dt(0).area_mno = "仕送り" Then
                     asum = edu_dt(0).first_year_money + edu_dt(0).send_money + (edu_dt(0).next_year_money + edu_dt(0).send_money) * (edu_dt(0).school_age - 1)
-                    chal1_val = Math.Ceiling(CDbl(chi_edu_college_school_val2.Text) * (edu_dt(0).first_year_money + _
+                    chal1_val = Math.Ceiling(college_total * (edu_dt(0).first_year_money + _
                                 edu_dt(0).send_money) / asum)
-                    chal2_val = Math.Ceiling(CDbl(chi_edu_college_school_val2.Text) * (edu_dt(0).next_year_money + _
+                    chal2_val = Math.Ceiling(college_total * (edu_dt(0).next_year_money + _
                                 edu_dt(0).send_money) / asum)
                 Else
                     asum = edu_dt(0).first_year_money + edu_dt(0).next_year_money * (edu_dt(0).school_age - 1)
-                    chal1_val = Math.Ceiling(CDbl(chi_edu_college_school_val2.Text) * (edu_dt(0).first_year_money) / asum)
-                    chal2_val = Math.Ceiling(CDbl(chi_edu_college_school_val2.Text) * (edu_dt(0).next_year_money) / asum)
+                    chal1_val = Math.Ceiling(college_total * (edu_dt(0).first_year_money) / asum)
+                    chal2_val = Math.Ceiling(college_total * (edu_dt(0).next_year_money) / asum)
                 End If
             End If
 
