@@ -269,7 +269,7 @@ Partial Public Class Form1
             ' This block is tested after the grade blocks, so for a child not yet at university it
             ' overwrites their results. Here y starts at the years until university entry instead
             ' of zero.
-            If Child_edu_tbl3dt(0).sch_status_mno = "" Or Child_edu_tbl3dt(0).sch_status_mno = "小学校" Or Child_edu_tbl3dt(0).sch_status_mno = "中学校" Or Child_edu_tbl3dt(0).sch_status_mno = "高校" Then
+            If Child_edu_tbl3dt(0).sch_status_mno = "" Or Child_edu_tbl3dt(0).sch_status_mno = "幼稚園" Or Child_edu_tbl3dt(0).sch_status_mno = "小学校" Or Child_edu_tbl3dt(0).sch_status_mno = "中学校" Or Child_edu_tbl3dt(0).sch_status_mno = "高校" Then
                 If fam_stru_tbldt(0).Isfam_birthdayNull() = False Then
                     age = Split(fam_stru_tbldt(0).fam_birthday, "/")
                     ' This is the base year minus the birth year. Being born on or before April 1
