@@ -66,6 +66,8 @@ Partial Public Class Form1
         Dim over_year As Double
         Dim pat_birth() As String
 
+        Dim college_total As Double
+        Double.TryParse(chi_edu_college_school_val4.Text, college_total)
         ' Without a master row nothing is saved, the labels keep their text, and the overall
         ' recalculation is not started.
         If edu_all.Rows.Count > 0 Then
@@ -86,7 +88,7 @@ Partial Public Class Form1
 
                             ' Ceiling rounds each year up to a whole unit, so the years can add up
                             ' to slightly more than the entered cost.
-                            val1 = Math.Ceiling(CType((chi_edu_college_school_val4.Text), Double) / (CType((edu_all(0).school_age - child(0).sch_status_grade + 1), Double)))
+                            val1 = Math.Ceiling(college_total / (CType((edu_all(0).school_age - child(0).sch_status_grade + 1), Double)))
                             val2 = val1
                         End If
                     Else
@@ -98,16 +100,16 @@ Partial Public Class Form1
                             ' ave_val = 1,800,000 + 1,500,000 × 3 = 6,300,000. Entering 6,300,000
                             ' then gives val1 1,800,000 and val2 1,500,000.
                             ave_val = edu_all(0).first_year_money + edu_all(0).send_money + (edu_all(0).next_year_money + edu_all(0).send_money) * (edu_all(0).school_age - 1)
-                            val1 = Math.Ceiling(CType((chi_edu_college_school_val4.Text), Double) * (edu_all(0).first_year_money + edu_all(0).send_money) / ave_val)
+                            val1 = Math.Ceiling(college_total * (edu_all(0).first_year_money + edu_all(0).send_money) / ave_val)
 
-                            val2 = Math.Ceiling(CType((chi_edu_college_school_val4.Text), Double) * (edu_all(0).next_year_money + edu_all(0).send_money) / ave_val)
+                            val2 = Math.Ceiling(college_total * (edu_all(0).next_year_money + edu_all(0).send_money) / ave_val)
                         Else
                             ' ave_val is a Double. If the master amounts sum to zero, the division
                             ' yields Infinity or NaN instead of throwing.
                             ave_val = edu_all(0).first_year_money + edu_all(0).next_year_money * (edu_all(0).school_age - 1)
-                            val1 = Math.Ceiling(CType((chi_edu_college_school_val4.Text), Double) * CType((edu_all(0).first_year_money), Double) / ave_val)
+                            val1 = Math.Ceiling(college_total * CType((edu_all(0).first_year_money), Double) / ave_val)
 
-                            val2 = Math.Ceiling(CType((chi_edu_college_school_val4.Text), Double) * CType((edu_all(0).next_year_money), Double) / ave_val)
+                            val2 = Math.Ceiling(college_total * CType((edu_all(0).next_year_money), Double) / ave_val)
                         End If
 
 
@@ -117,12 +119,12 @@ Partial Public Class Form1
                     If child(0).area_mno = "仕送り" Then
 
                         ave_val = edu_all(0).first_year_money + edu_all(0).send_money + (edu_all(0).next_year_money + edu_all(0).send_money) * (edu_all(0).school_age - 1)
-                        val1 = Math.Ceiling(CType((chi_edu_college_school_val4.Text), Double) * (edu_all(0).first_year_money + edu_all(0).send_money) / ave_val)
-                        val2 = Math.Ceiling(CType((chi_edu_college_school_val4.Text), Double) * (edu_all(0).next_year_money + edu_all(0).send_money) / ave_val)
+                        val1 = Math.Ceiling(college_total * (edu_all(0).first_year_money + edu_all(0).send_money) / ave_val)
+                        val2 = Math.Ceiling(college_total * (edu_all(0).next_year_money + edu_all(0).send_money) / ave_val)
                     Else
                         ave_val = edu_all(0).first_year_money + edu_all(0).next_year_money * (edu_all(0).school_age - 1)
-                        val1 = Math.Ceiling(CType((chi_edu_college_school_val4.Text), Double) * CType((edu_all(0).first_year_money), Double) / ave_val)
-                        val2 = Math.Ceiling(CType((chi_edu_college_school_val4.Text), Double) * CType((edu_all(0).next_year_money), Double) / ave_val)
+                        val1 = Math.Ceiling(college_total * CType((edu_all(0).first_year_money), Double) / ave_val)
+                        val2 = Math.Ceiling(college_total * CType((edu_all(0).next_year_money), Double) / ave_val)
                     End If
 
                 End If
@@ -345,7 +347,7 @@ Partial Public Class Form1
 
             ' This runs after the grade blocks, so for these statuses its values replace anything
             ' those blocks set. Inflation starts at the number of years until university entry.
-            If child(0).sch_status_mno = "" Or child(0).sch_status_mno = "小学校" Or child(0).sch_status_mno = "中学校" Or
+            If child(0).sch_status_mno = "" Or child(0).sch_status_mno = "幼稚園" Or child(0).sch_status_mno = "小学校" Or child(0).sch_status_mno = "中学校" Or
                 child(0).sch_status_mno = "高校" Then
                 '20歳までだから逆算していないといけない場合
 
