@@ -46,6 +46,8 @@ Partial Public Class Form1
             End If
         End If
         Dim edu_mdt As moneyDataSet.edu_mstDataTable = Edu_mstTableAdapter.GetData(colstr)
+        Dim college_total As Double
+        Double.TryParse(chi_edu_college_school_val5.Text, college_total)
         ' With no matching master row nothing is recalculated or saved, and the labels keep their
         ' old values.
         If edu_mdt.Rows.Count > 0 Then
@@ -61,7 +63,7 @@ Partial Public Class Form1
                             ' including this one. For example, 3,000,000 with school_age 4 and
                             ' grade 2 gives 3 years of 1,000,000. If the grade exceeds school_age,
                             ' both amounts stay 0.
-                            first_money = Math.Ceiling(chi_edu_college_school_val5.Text / (edu_mdt(0).school_age - child_col_tbl_dt(0).sch_status_grade + 1))
+                            first_money = Math.Ceiling(college_total / (edu_mdt(0).school_age - child_col_tbl_dt(0).sch_status_grade + 1))
                             next_money = first_money
                         End If
                     Else
@@ -73,27 +75,25 @@ Partial Public Class Form1
                             ' then gives 1,600,000 and 1,400,000. Ceiling rounds up, so the yearly
                             ' amounts can add up to slightly more than the total.
                             dousa_sum_val = edu_mdt(0).first_year_money + edu_mdt(0).send_money + (edu_mdt(0).next_year_money + edu_mdt(0).send_money) * (edu_mdt(0).school_age - 1)
-                            ' The text box is converted to a number implicitly, so a non-numeric
-                            ' entry throws here.
-                            first_money = Math.Ceiling(chi_edu_college_school_val5.Text * (edu_mdt(0).first_year_money + edu_mdt(0).send_money) / dousa_sum_val)
-                            next_money = Math.Ceiling(chi_edu_college_school_val5.Text * (edu_mdt(0).next_year_money + edu_mdt(0).send_money) / dousa_sum_val)
+                            first_money = Math.Ceiling(college_total * (edu_mdt(0).first_year_money + edu_mdt(0).send_money) / dousa_sum_val)
+                            next_money = Math.Ceiling(college_total * (edu_mdt(0).next_year_money + edu_mdt(0).send_money) / dousa_sum_val)
                         Else
                             ' Same split without the allowance. A master row whose yearly amounts
                             ' are all 0 makes the divisor 0.
                             dousa_sum_val = edu_mdt(0).first_year_money + edu_mdt(0).next_year_money * (edu_mdt(0).school_age - 1)
-                            first_money = Math.Ceiling(chi_edu_college_school_val5.Text * edu_mdt(0).first_year_money / dousa_sum_val)
-                            next_money = Math.Ceiling(chi_edu_college_school_val5.Text * edu_mdt(0).next_year_money / dousa_sum_val)
+                            first_money = Math.Ceiling(college_total * edu_mdt(0).first_year_money / dousa_sum_val)
+                            next_money = Math.Ceiling(college_total * edu_mdt(0).next_year_money / dousa_sum_val)
                         End If
                     End If
                 Else
                     If child_col_tbl_dt(0).area_mno = "仕送り" Then
                         dousa_sum_val = edu_mdt(0).first_year_money + edu_mdt(0).send_money + (edu_mdt(0).next_year_money + edu_mdt(0).send_money) * (edu_mdt(0).school_age - 1)
-                        first_money = Math.Ceiling(chi_edu_college_school_val5.Text * (edu_mdt(0).first_year_money + edu_mdt(0).send_money) / dousa_sum_val)
-                        next_money = Math.Ceiling(chi_edu_college_school_val5.Text * (edu_mdt(0).next_year_money + edu_mdt(0).send_money) / dousa_sum_val)
+                        first_money = Math.Ceiling(college_total * (edu_mdt(0).first_year_money + edu_mdt(0).send_money) / dousa_sum_val)
+                        next_money = Math.Ceiling(college_total * (edu_mdt(0).next_year_money + edu_mdt(0).send_money) / dousa_sum_val)
                     Else
                         dousa_sum_val = edu_mdt(0).first_year_money + edu_mdt(0).next_year_money * (edu_mdt(0).school_age - 1)
-                        first_money = Math.Ceiling(chi_edu_college_school_val5.Text * edu_mdt(0).first_year_money / dousa_sum_val)
-                        next_money = Math.Ceiling(chi_edu_college_school_val5.Text * edu_mdt(0).next_year_money / dousa_sum_val)
+                        first_money = Math.Ceiling(college_total * edu_mdt(0).first_year_money / dousa_sum_val)
+                        next_money = Math.Ceiling(college_total * edu_mdt(0).next_year_money / dousa_sum_val)
                     End If
                 End If
             End If
@@ -272,7 +272,7 @@ Partial Public Class Form1
             ' overwrite any grade-based values above. The inflation exponent starts at the number
             ' of years until university, so every year is inflated from now rather than from
             ' entry.
-            If child_col_tbl_dt(0).sch_status_mno = "" Or child_col_tbl_dt(0).sch_status_mno = "小学校" Or child_col_tbl_dt(0).sch_status_mno = "中学校" Or child_col_tbl_dt(0).sch_status_mno = "高校" Then
+            If child_col_tbl_dt(0).sch_status_mno = "" Or child_col_tbl_dt(0).sch_status_mno = "幼稚園" Or child_col_tbl_dt(0).sch_status_mno = "小学校" Or child_col_tbl_dt(0).sch_status_mno = "中学校" Or child_col_tbl_dt(0).sch_status_mno = "高校" Then
                 Dim chi_t_date As Double
                 If Not fam_pat_dt(0).Isfam_birthdayNull Then
                     Dim s_birthday = fam_pat_dt(0).fam_birthday
