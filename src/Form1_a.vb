@@ -63,15 +63,16 @@ Partial Public Class Form1
         stdmdn = "小学校" + childedunoDatatable4_6(0).ele_school_mno
         Dim edu_mstDatatable3 As moneyDataSet.edu_mstDataTable
         edu_mstDatatable3 = Edu_mstTableAdapter.GetData(stdmdn)
+        Dim ele_total As Double
+        Double.TryParse(subinc_chi_edu_ele_school_val6.Text, ele_total)
         ' Without a master row nothing is stored, shown or recalculated.
         If edu_mstDatatable3.Rows.Count > 0 Then
             If childedunoDatatable4_6(0).sch_status_mno = "小学校" Then
                 If childedunoDatatable4_6(0).sch_status_grade <> 1 Then
                     ' The entry is split equally over the remaining years and rounded up, so the
                     ' stored years can add up to slightly more than the entry. Example: school_age
-                    ' 6, grade 4 and an entry of 300001 give three years of 100001. Empty or
-                    ' non-numeric text makes CDbl throw.
-                    ele_val5 = Math.Ceiling(CDbl(subinc_chi_edu_ele_school_val6.Text) / CDbl(edu_mstDatatable3(0).school_age - childedunoDatatable4_6(0).sch_status_grade + 1))
+                    ' 6, grade 4 and an entry of 300001 give three years of 100001.
+                    ele_val5 = Math.Ceiling(ele_total / CDbl(edu_mstDatatable3(0).school_age - childedunoDatatable4_6(0).sch_status_grade + 1))
 
                     ele_val6 = ele_val5
                 Else
@@ -80,8 +81,8 @@ Partial Public Class Form1
                     ' later-year costs. Example: 120000 and 100000 over 6 years give 620000; an
                     ' entry of 620000 yields 120000 for year 1 and 100000 for each later year.
                     total_money6 = CDbl(edu_mstDatatable3(0).first_year_money + edu_mstDatatable3(0).next_year_money * (edu_mstDatatable3(0).school_age - 1))
-                    ele_val5 = Math.Ceiling(CDbl(subinc_chi_edu_ele_school_val6.Text) * CDbl(edu_mstDatatable3(0).first_year_money) / total_money6)
-                    ele_val6 = Math.Ceiling(CDbl(subinc_chi_edu_ele_school_val6.Text) * CDbl(edu_mstDatatable3(0).next_year_money) / total_money6)
+                    ele_val5 = Math.Ceiling(ele_total * CDbl(edu_mstDatatable3(0).first_year_money) / total_money6)
+                    ele_val6 = Math.Ceiling(ele_total * CDbl(edu_mstDatatable3(0).next_year_money) / total_money6)
                 End If
             ElseIf childedunoDatatable4_6(0).sch_status_mno = "大学" Or childedunoDatatable4_6(0).sch_status_mno = "高校" Or childedunoDatatable4_6(0).sch_status_mno = "中学校" Then
                 ele_val5 = 0
@@ -91,8 +92,8 @@ Partial Public Class Form1
                 ' split as grade 1.
                 Dim total_money6 As Double
                 total_money6 = CDbl(edu_mstDatatable3(0).first_year_money + edu_mstDatatable3(0).next_year_money * (edu_mstDatatable3(0).school_age - 1))
-                ele_val5 = Math.Ceiling(CDbl(subinc_chi_edu_ele_school_val6.Text) * CDbl(edu_mstDatatable3(0).first_year_money) / total_money6)
-                ele_val6 = Math.Ceiling(CDbl(subinc_chi_edu_ele_school_val6.Text) * CDbl(edu_mstDatatable3(0).next_year_money) / total_money6)
+                ele_val5 = Math.Ceiling(ele_total * CDbl(edu_mstDatatable3(0).first_year_money) / total_money6)
+                ele_val6 = Math.Ceiling(ele_total * CDbl(edu_mstDatatable3(0).next_year_money) / total_money6)
             End If
 
             ' kansan_val counts years from the base date and is the exponent of the yearly
@@ -215,7 +216,7 @@ Partial Public Class Form1
                 ele6_upval = (1 + edu_up_per / 100) ^ kansan_val * ele_val6
             End If
 
-            If childedunoDatatable4_6(0).sch_status_mno = "" Then
+            If childedunoDatatable4_6(0).sch_status_mno = "" Or childedunoDatatable4_6(0).sch_status_mno = "幼稚園" Then
                 ' With a null birthday now_age stays 0 before the base-date adjustment, so grade 1
                 ' is placed 7 or 8 years ahead.
                 If Not familystructureDatatable2(0).Isfam_birthdayNull() Then
