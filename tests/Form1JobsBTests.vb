@@ -140,6 +140,30 @@ Public Class Form1JobsBTests
     End Sub
 
     <Fact>
+    Public Sub J19_a_kindergarten_child_gets_every_school_year_grown_until_entry()
+        '幼稚園2年と記録された子（基準日 2024/04/01 に4歳）。小学校まで3年、高校まで12年、大学まで15年
+        AddChild(2, "山田 花子", "子供２", "2019/05/01", 4)
+        Exec("INSERT INTO child_edu_tbl (family_no, fami_pat_no, child_edu_no, child_edu_fs_no, sch_status_mno, sch_status_grade) VALUES (1, 1, 2, '山田 花子', '幼稚園', 2)")
+        Exec("UPDATE increase_budget_pay_tbl SET education_up_per = 2 WHERE family_no = 1 AND fami_pat_no = 1")
+        Dim f = OpenForm1()
+        SelectTab(f, f.child_lifeeve_tab)
+
+        '公立小学校 350,000＋320,000×5、公立高校 520,000＋450,000×2、国立大学 820,000＋540,000×3 の割合で分け、1年目から入学までの年数分上がる
+        Type(f.chi_edu_ele_school_val2, "1950000", f.chi_edu_mid_school_val2)
+        Type(f.chi_edu_high_school_val2, "1420000", f.chi_edu_mid_school_val2)
+        Type(f.chi_edu_college_school_val2, "2440000", f.chi_edu_mid_school_val2)
+        Dim where As String = " FROM child_edu_tbl WHERE family_no = 1 AND fami_pat_no = 1 AND child_edu_no = 2"
+        Assert.Equal(350000, CInt(Scalar("SELECT ele1_val" & where)))
+        Assert.Equal(CInt(350000 * 1.02 ^ 3), CInt(Scalar("SELECT ele1_upval" & where)))
+        Assert.Equal(CInt(320000 * 1.02 ^ 4), CInt(Scalar("SELECT ele2_upval" & where)))
+        Assert.Equal(520000, CInt(Scalar("SELECT high1_val" & where)))
+        Assert.Equal(CInt(520000 * 1.02 ^ 12), CInt(Scalar("SELECT high1_upval" & where)))
+        Assert.Equal(820000, CInt(Scalar("SELECT uni1_val" & where)))
+        Assert.Equal(CInt(820000 * 1.02 ^ 15), CInt(Scalar("SELECT uni1_upval" & where)))
+        Assert.Empty(Messages)
+    End Sub
+
+    <Fact>
     Public Sub J21_child_support_pensions_and_company_benefits_are_stored()
         AddChild(2, "山田 一郎", "子供１", "2015/06/10", 8)
         Dim f = OpenForm1()
