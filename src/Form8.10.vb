@@ -27,7 +27,7 @@ Partial Public Class Form8
 
         Dim fam_stru As moneyDataSet.fam_stru_tblDataTable
         fam_stru = Fam_stru_tblTableAdapter.GetDataBy1(CInt(family_no_text.Text), CInt(fami_pat_no_text.Text), eme_che_edu(0).child_edu_fs_no)
-        Dim ele4_val As Integer = CInt(ele4_val_text.Text)
+        Dim ele4_val As Integer = box_val(ele4_val_text.Text)
         Dim ele4_upval As Integer
         ' Worked example: a child aged 5 gives 12 - 5 - 3 = 4 years of growth. For ages above 9
         ' the exponent is negative and the projected value is smaller than the entered one.
@@ -42,7 +42,7 @@ Partial Public Class Form8
         Eme_chi_edu_tblTableAdapter.ele4_upval_up(ele4_upval, CInt(family_no_text.Text), CInt(fami_pat_no_text.Text), eme_che_edu(0).emergency_pat_no, eme_che_edu(0).child_edu_no)
 
         '2.학교 비상비 총액  업데이트
-        ele_all_val.Text = CInt(ele1_val_text.Text) + CInt(ele2_val_text.Text) + CInt(ele3_val_text.Text) + CInt(ele4_val_text.Text) + CInt(ele5_val_text.Text) + CInt(ele6_val_text.Text)
+        ele_all_val.Text = box_val(ele1_val_text.Text) + box_val(ele2_val_text.Text) + box_val(ele3_val_text.Text) + box_val(ele4_val_text.Text) + box_val(ele5_val_text.Text) + box_val(ele6_val_text.Text)
         Eme_chi_edu_tblTableAdapter.ele_school_val_up(CInt(ele_all_val.Text), CInt(family_no_text.Text), CInt(fami_pat_no_text.Text), eme_che_edu(0).emergency_pat_no, eme_che_edu(0).child_edu_no)
 
         '3. 총액 업데이트 
