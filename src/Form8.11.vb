@@ -34,7 +34,7 @@ Partial Public Class Form8
         ' The family-structure row for this child supplies the age used as the start of the
         ' projection.
         fams = Fam_stru_tblTableAdapter.GetDataBy1(CInt(family_no_text.Text), CInt(fami_pat_no_text.Text), eme(0).child_edu_fs_no)
-        eleval = CInt(ele5_val_text.Text)
+        eleval = box_val(ele5_val_text.Text)
         ' The exponent is 10 minus the age. Age 10 leaves the cost unchanged, and an age above 10
         ' gives a negative exponent that discounts it.
         Dim re As Integer = 12 - fams(0).age - 2
@@ -43,8 +43,8 @@ Partial Public Class Form8
         ' on assignment.
         eleupval = eleval * ((1 + (up_rate / 100)) ^ re)
         Eme_chi_edu_tblTableAdapter.ele5_upval_up(eleupval, CInt(family_no_text.Text), CInt(fami_pat_no_text.Text), CInt(eme(0).emergency_pat_no), CInt(eme(0).child_edu_no))
-        ' Sums the six elementary years from their text boxes, so a blank box throws here.
-        ele_all_val.Text = CInt(ele1_val_text.Text) + CInt(ele2_val_text.Text) + CInt(ele3_val_text.Text) + CInt(ele4_val_text.Text) + CInt(ele5_val_text.Text) + CInt(ele6_val_text.Text)
+        ' Sums the six elementary years from their text boxes; a blank box counts as 0.
+        ele_all_val.Text = box_val(ele1_val_text.Text) + box_val(ele2_val_text.Text) + box_val(ele3_val_text.Text) + box_val(ele4_val_text.Text) + box_val(ele5_val_text.Text) + box_val(ele6_val_text.Text)
         Eme_chi_edu_tblTableAdapter.ele_school_val_up(CInt(ele_all_val.Text), CInt(family_no_text.Text), CInt(fami_pat_no_text.Text), CInt(eme(0).emergency_pat_no), CInt(eme(0).child_edu_no))
         ' This second read has to follow both updates above, or the totals would miss the new
         ' projection and school sum.
