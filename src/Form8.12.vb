@@ -46,8 +46,8 @@ Partial Public Class Form8
 
         Dim ele_1_t, ele_2_t As Integer
 
-        ' The implicit String to Integer conversion throws on empty or non-numeric text.
-        ele_1_t = ele6_val_text.Text
+        ' An empty box counts as 0.
+        ele_1_t = box_val(ele6_val_text.Text)
 
         Dim mmm As Integer
 
@@ -62,9 +62,9 @@ Partial Public Class Form8
 
         Eme_chi_edu_tblTableAdapter.ele6_upval_up(ele_2_t, Me.family_no_text.Text, Me.fami_pat_no_text.Text, eme_chi_edu_tbl_Data(0).emergency_pat_no, eme_chi_edu_tbl_Data(0).child_edu_no)
 
-        ' The school-stage total adds the six year costs as typed, not the grown values. Any empty
-        ' box throws here.
-        ele_all_val.Text = CInt(ele1_val_text.Text) + CInt(ele2_val_text.Text) + CInt(ele3_val_text.Text) + CInt(ele4_val_text.Text) + CInt(ele5_val_text.Text) + CInt(ele6_val_text.Text)
+        ' The school-stage total adds the six year costs as typed, not the grown values. An empty
+        ' box counts as 0.
+        ele_all_val.Text = box_val(ele1_val_text.Text) + box_val(ele2_val_text.Text) + box_val(ele3_val_text.Text) + box_val(ele4_val_text.Text) + box_val(ele5_val_text.Text) + box_val(ele6_val_text.Text)
 
         ' Only after the ele6 grown value and the stage total are stored does the re-read below
         ' pick up both.
