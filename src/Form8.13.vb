@@ -48,7 +48,7 @@ Partial Public Class Form8
         ' the age.
         fa_st_dt = Me.Fam_stru_tblTableAdapter.GetDataBy1(CInt(family_no_text.Text), CInt(fami_pat_no_text.Text), eme_chi_edu_dt(0).child_edu_fs_no)
 
-        base_val = CInt(mid1_val_text.Text)
+        base_val = box_val(mid1_val_text.Text)
 
         Dim rate_val As Integer
         ' Years until the first middle-school year: (15 - age) - 3, i.e. 12 - age. Age 5 gives 7;
@@ -64,7 +64,7 @@ Partial Public Class Form8
         Me.Eme_chi_edu_tblTableAdapter.mid1_upval_up(rate_val, CInt(family_no_text.Text), CInt(fami_pat_no_text.Text), eme_chi_edu_dt(0).emergency_pat_no, eme_chi_edu_dt(0).child_edu_no)
 
         ' This total uses the entered values of the three years, not the projected ones.
-        mid_all_val.Text = CInt(Me.mid1_val_text.Text) + CInt(Me.mid2_val_text.Text) + CInt(Me.mid3_val_text.Text)
+        mid_all_val.Text = box_val(Me.mid1_val_text.Text) + box_val(Me.mid2_val_text.Text) + box_val(Me.mid3_val_text.Text)
 
         Me.Eme_chi_edu_tblTableAdapter.mid_school_val_up(CInt(mid_all_val.Text), CInt(family_no_text.Text), CInt(fami_pat_no_text.Text), eme_chi_edu_dt(0).emergency_pat_no, eme_chi_edu_dt(0).child_edu_no)
 
