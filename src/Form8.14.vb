@@ -32,8 +32,8 @@ Partial Public Class Form8
         ' supplies the age.
         ds2 = Fam_stru_tblTableAdapter.GetDataBy1(family_no_text.Text, fami_pat_no_text.Text, ds6.Item(0).child_edu_fs_no)
         Dim target_inc_mid_val As Integer
-        ' Empty or non-numeric text throws when it is converted to Integer.
-        target_inc_mid_val = mid2_val_text.Text
+        ' An empty box counts as 0.
+        target_inc_mid_val = box_val(mid2_val_text.Text)
         Dim definc_val As Integer
         ' The exponent works out to 13 minus the age. For example, age 5, a rate of 3 and an entry
         ' of 100000 give 1.03^8 * 100000 = 126677.008, which is stored as 126677. An age above 13
@@ -44,7 +44,7 @@ Partial Public Class Form8
         ' through the UpdateAll call above.
         Eme_chi_edu_tblTableAdapter.mid2_upval_up(definc_val, family_no_text.Text, fami_pat_no_text.Text, ds6.Item(0).emergency_pat_no, ds6.Item(0).child_edu_no)
         ' The school-stage total adds the three raw entries, not the grown ones.
-        mid_all_val.Text = CInt(mid1_val_text.Text) + CInt(mid2_val_text.Text) + CInt(mid3_val_text.Text)
+        mid_all_val.Text = box_val(mid1_val_text.Text) + box_val(mid2_val_text.Text) + box_val(mid3_val_text.Text)
         Eme_chi_edu_tblTableAdapter.mid_school_val_up(mid_all_val.Text, family_no_text.Text, fami_pat_no_text.Text, ds6.Item(0).emergency_pat_no, ds6.Item(0).child_edu_no)
 
         Dim ds7 As moneyDataSet.eme_chi_edu_tblDataTable
