@@ -39,9 +39,9 @@ Partial Public Class Form8
 
         Eme_chi_edu_tblTableAdapter.mid3_upval_up(upval_mid3, family_no_text.Text, fami_pat_no_text.Text, eme_chi_edu_tbl_datas(0).emergency_pat_no, eme_chi_edu_tbl_datas(0).child_edu_no)
 
-        ' This sums the raw entries from the three text boxes, not the projected values. The other
-        ' two boxes must hold a number.
-        mid_all_val.Text = CInt(mid1_val_text.Text) + CInt(mid2_val_text.Text) + varmid3
+        ' This sums the raw entries from the three text boxes, not the projected values. An empty
+        ' box counts as 0.
+        mid_all_val.Text = box_val(mid1_val_text.Text) + box_val(mid2_val_text.Text) + varmid3
         Eme_chi_edu_tblTableAdapter.mid_school_val_up(mid_all_val.Text, family_no_text.Text, fami_pat_no_text.Text, eme_chi_edu_tbl_datas(0).emergency_pat_no, eme_chi_edu_tbl_datas(0).child_edu_no)
 
         Dim all_val As Integer
