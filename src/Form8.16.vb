@@ -31,9 +31,8 @@ Partial Public Class Form8
 
         ' The child's age comes from the family-structure row linked through child_edu_fs_no.
         Dim fam_stru_data As moneyDataSet.fam_stru_tblDataTable = Fam_stru_tblTableAdapter.GetDataBy1(family_no_text.Text, fami_pat_no_text.Text, eme_chi_data.Item(0).child_edu_fs_no)
-        ' A blank or non-numeric entry throws here. By then the raw value has already been saved,
-        ' but no projected value has been written.
-        Dim val As Integer = high1_val_text.Text
+        ' An empty box counts as 0.
+        Dim val As Integer = box_val(high1_val_text.Text)
         Dim after_val As Integer
         ' The exponent is 15 minus the child's age, so the cost grows until the child is 15. For
         ' example, age 10 with per 2 gives 1.02^5 ≈ 1.104, and 500000 becomes 552040. Age 15
@@ -41,9 +40,8 @@ Partial Public Class Form8
         after_val = val * ((1 + per / 100) ^ ((18 - fam_stru_data.Item(0).age) - 3))
 
         Eme_chi_edu_tblTableAdapter.high1_upval_up(after_val, family_no_text.Text, fami_pat_no_text.Text, eme_chi_data.Item(0).emergency_pat_no, eme_chi_data.Item(0).child_edu_no)
-        ' This sums the three raw entries, not the projected values. Each CInt throws if its box
-        ' is blank.
-        high_all_val.Text = CInt(high1_val_text.Text) + CInt(high2_val_text.Text) + CInt(high3_val_text.Text)
+        ' This sums the three raw entries, not the projected values. A blank box counts as 0.
+        high_all_val.Text = box_val(high1_val_text.Text) + box_val(high2_val_text.Text) + box_val(high3_val_text.Text)
         Eme_chi_edu_tblTableAdapter.high_school_val_up(high_all_val.Text, family_no_text.Text, fami_pat_no_text.Text, eme_chi_data.Item(0).emergency_pat_no, eme_chi_data.Item(0).child_edu_no)
 
 
