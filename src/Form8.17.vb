@@ -31,9 +31,8 @@ Partial Public Class Form8
         Dim fam_stru_tbl As MoneyDataSet.fam_stru_tblDataTable
         fam_stru_tbl = Fam_stru_tblTableAdapter.GetDataBy1(family_no_text.Text, fami_pat_no_text.Text, eme_chi_edu.Item(0).child_edu_fs_no)
         Dim high_val2 As Integer
-        ' The text is converted implicitly. If it is not a whole number, this throws after the
-        ' save above has already happened.
-        high_val2 = high2_val_text.Text
+        ' An empty box counts as 0.
+        high_val2 = box_val(high2_val_text.Text)
         Dim high_up_val2 As Integer
         Dim times_education As Integer
         ' This is the number of years until the cost is paid, taken as 18 minus the child's age
@@ -48,7 +47,7 @@ Partial Public Class Form8
 
         ' The three yearly values are read from the text boxes, not the database. The label is
         ' then passed as text to the update below.
-        Me.high_all_val.Text = CInt(high1_val_text.Text) + CInt(high2_val_text.Text) + CInt(high3_val_text.Text)
+        Me.high_all_val.Text = box_val(high1_val_text.Text) + box_val(high2_val_text.Text) + box_val(high3_val_text.Text)
         Eme_chi_edu_tblTableAdapter.high_school_val_up(high_all_val.Text, family_no_text.Text, fami_pat_no_text.Text, eme_chi_edu.Item(0).emergency_pat_no, eme_chi_edu.Item(0).child_edu_no)
 
         Dim all_val, up_val As Integer
