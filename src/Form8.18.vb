@@ -54,7 +54,7 @@ Partial Public Class Form8
 
         Me.Eme_chi_edu_tblTableAdapter.high3_upval_up(high3_upval, family_no_text.Text, fami_pat_no_text.Text, CalData(0).emergency_pat_no, CalData(0).child_edu_no)
         ' This total adds the three entered yearly values, not the inflated ones.
-        high_all_val.Text = CInt(high1_val_text.Text) + CInt(high2_val_text.Text) + byval0
+        high_all_val.Text = box_val(high1_val_text.Text) + box_val(high2_val_text.Text) + byval0
         Me.Eme_chi_edu_tblTableAdapter.high_school_val_up(high_all_val.Text, family_no_text.Text, fami_pat_no_text.Text, CalData(0).emergency_pat_no, CalData(0).child_edu_no)
 
 
