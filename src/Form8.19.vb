@@ -34,9 +34,8 @@ Partial Public Class Form8
         ' and its age sets the compounding period.
         Dim fam_stru_tbl = Fam_stru_tblTableAdapter.GetDataBy1(family_no_text.Text, fami_pat_no_text.Text, eme_chi_edu_tbl(0).child_edu_fs_no)
 
-        ' CInt throws on empty or non-numeric text, so all six preschool boxes must hold numbers.
-        ' A .5 fraction rounds to the nearest even integer.
-        Dim now_val = CInt(preuni1_val_text.Text), up_val As Integer
+        ' An empty box counts as 0. A .5 fraction rounds to the nearest even integer.
+        Dim now_val = box_val(preuni1_val_text.Text), up_val As Integer
         ' Years to compound over: 23 - age - 6, which is 17 - age. A 3-year-old gives 14 years, 17
         ' gives a factor of 1, and above 17 the exponent is negative, so the value shrinks instead
         ' of growing.
@@ -49,8 +48,8 @@ Partial Public Class Form8
 
         ' Sums the six entered preschool-year values, not their projections. The label then holds
         ' the result as text.
-        preuni_all_val.Text = CInt(preuni1_val_text.Text) + CInt(preuni2_val_text.Text) + CInt(preuni3_val_text.Text) + CInt(preuni4_val_text.Text) + _
-        CInt(preuni5_val_text.Text) + CInt(preuni6_val_text.Text)
+        preuni_all_val.Text = box_val(preuni1_val_text.Text) + box_val(preuni2_val_text.Text) + box_val(preuni3_val_text.Text) + box_val(preuni4_val_text.Text) + _
+        box_val(preuni5_val_text.Text) + box_val(preuni6_val_text.Text)
         Eme_chi_edu_tblTableAdapter.preuni_school_val_up(CInt(preuni_all_val.Text), family_no_text.Text, fami_pat_no_text.Text, eme_chi_edu_tbl(0).emergency_pat_no, eme_chi_edu_tbl(0).child_edu_no)
 
         Dim chi_edu_all_val As Integer, chi_edu_all_upval As Integer
