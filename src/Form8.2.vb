@@ -9,8 +9,8 @@ Partial Public Class Form8
     ''' <summary>
     ''' Saves the edited second kindergarten year cost, projects it forward by the education
     ''' inflation rate, rewrites the school and overall education totals, and refreshes the matching
-    ''' plan tables on Form1. The kind text boxes must hold whole numbers, and each lookup must
-    ''' return at least one row, or a conversion or index exception is thrown part-way through.
+    ''' plan tables on Form1. An empty kind text box counts as 0. Each lookup must return at least
+    ''' one row, or an index exception is thrown part-way through.
     ''' </summary>
     Private Sub kind2_val_text_Validated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles kind2_val_text.Validated
 
@@ -52,9 +52,8 @@ Partial Public Class Form8
         Dim edu_age As Integer
         Dim val_up As Integer
 
-        ' Implicit string-to-Integer conversion. Empty or non-numeric text throws here, after
-        ' UpdateAll has already saved the row.
-        val1_t = kind2_val_text.Text
+        ' An empty box counts as 0.
+        val1_t = box_val(kind2_val_text.Text)
 
         ' For a child aged 0 the exponent is 1. Age 1 gives 0, which keeps the entered value
         ' unchanged. Older ages give negative exponents, which shrink the value.
@@ -65,9 +64,8 @@ Partial Public Class Form8
 
         Eme_chi_edu_tblTableAdapter.kind2_upval_up(val_up, family_no_text.Text, fami_pat_no_text.Text, Eme_chi_edu_tblData(0).emergency_pat_no, Eme_chi_edu_tblData(0).child_edu_no)
 
-        ' CInt on each box means an empty box in any of the six kindergarten fields throws. This
-        ' sum becomes the stored kindergarten total.
-        kind_all_val.Text = CInt(kind1_val_text.Text) + CInt(kind2_val_text.Text) + CInt(kind3_val_text.Text) + CInt(kind4_val_text.Text) + CInt(kind5_val_text.Text) + CInt(kind6_val_text.Text)
+        ' An empty box counts as 0. This sum becomes the stored kindergarten total.
+        kind_all_val.Text = box_val(kind1_val_text.Text) + box_val(kind2_val_text.Text) + box_val(kind3_val_text.Text) + box_val(kind4_val_text.Text) + box_val(kind5_val_text.Text) + box_val(kind6_val_text.Text)
 
         Eme_chi_edu_tblTableAdapter.kind_school_val_up(kind_all_val.Text, family_no_text.Text, fami_pat_no_text.Text, Eme_chi_edu_tblData(0).emergency_pat_no, Eme_chi_edu_tblData(0).child_edu_no)
 
