@@ -20,7 +20,7 @@ Partial Public Class Form8
         ' child_edu_fs_no picks the family-structure row of this child, whose age sets the
         ' projection length.
         Dim famstrtbl = Fam_stru_tblTableAdapter.GetDataBy1(CInt(family_no_text.Text), CInt(fami_pat_no_text.Text), edutbl(0).child_edu_fs_no)
-        Dim preuni2_val As Integer = CInt(preuni2_val_text.Text)
+        Dim preuni2_val As Integer = box_val(preuni2_val_text.Text)
         Dim preuni2_upval As Integer
         ' This is 18 minus the child's age. A child aged 3 gives 15 years; a child older than 18
         ' gives a negative count.
@@ -29,9 +29,9 @@ Partial Public Class Form8
         ' years and a cost of 100000: 1.02^15 is about 1.3459, so 134587 is stored.
         preuni2_upval = (((1 + (edu_per / 100)) ^ per) * preuni2_val)
         Eme_chi_edu_tblTableAdapter.preuni2_upval_up(preuni2_upval, CInt(family_no_text.Text), CInt(fami_pat_no_text.Text), edutbl(0).emergency_pat_no, edutbl(0).child_edu_no)
-        ' The stage total is taken from the six text boxes, not the database, and an empty or
-        ' non-numeric box makes CInt throw.
-        preuni_all_val.Text = CInt(preuni1_val_text.Text) + CInt(preuni2_val_text.Text) + CInt(preuni3_val_text.Text) + CInt(preuni4_val_text.Text) + CInt(preuni5_val_text.Text) + CInt(preuni6_val_text.Text)
+        ' The stage total is taken from the six text boxes, not the database; an empty box counts
+        ' as 0.
+        preuni_all_val.Text = box_val(preuni1_val_text.Text) + box_val(preuni2_val_text.Text) + box_val(preuni3_val_text.Text) + box_val(preuni4_val_text.Text) + box_val(preuni5_val_text.Text) + box_val(preuni6_val_text.Text)
         Eme_chi_edu_tblTableAdapter.preuni_school_val_up(preuni_all_val.Text, CInt(family_no_text.Text), CInt(fami_pat_no_text.Text), edutbl(0).emergency_pat_no, edutbl(0).child_edu_no)
         Dim val, upval As Integer
         ' The rows are read again so that the totals include the values written above.
