@@ -34,9 +34,8 @@ Partial Public Class Form8
         mi1 = eme1.Item(0).education_up_per
         ' The child's age row is found through child_edu_fs_no of the first education row.
         inc3 = Me.Fam_stru_tblTableAdapter.GetDataBy1(family_no_text.Text, fami_pat_no_text.Text, eme.Item(0).child_edu_fs_no)
-        ' The text is converted to Integer, so a decimal entry is rounded and non-numeric text
-        ' raises InvalidCastException.
-        ye = preuni3_val_text.Text
+        ' An empty box counts as 0, and a decimal entry is rounded.
+        ye = box_val(preuni3_val_text.Text)
         Dim yu As Integer
         Dim y3 As Integer
         ' The two steps give y3 = 19 - age. Age 10 gives 9 years. A child older than 19 gives a
@@ -51,9 +50,8 @@ Partial Public Class Form8
         ' The row to update is located by the emergency and child keys of the first row read
         ' above, and the same keys are used for every update below.
         Me.Eme_chi_edu_tblTableAdapter.preuni3_upval_up(yu, family_no_text.Text, fami_pat_no_text.Text, eme.Item(0).emergency_pat_no, eme.Item(0).child_edu_no)
-        ' CInt raises InvalidCastException on a blank or non-numeric box, so all six boxes need a
-        ' number before the total can be saved.
-        preuni_all_val.Text = CInt(preuni1_val_text.Text) + CInt(preuni2_val_text.Text) + CInt(preuni3_val_text.Text) + CInt(preuni4_val_text.Text) + CInt(preuni5_val_text.Text) + CInt(preuni6_val_text.Text)
+        ' A blank box counts as 0.
+        preuni_all_val.Text = box_val(preuni1_val_text.Text) + box_val(preuni2_val_text.Text) + box_val(preuni3_val_text.Text) + box_val(preuni4_val_text.Text) + box_val(preuni5_val_text.Text) + box_val(preuni6_val_text.Text)
         Me.Eme_chi_edu_tblTableAdapter.preuni_school_val_up(preuni_all_val.Text, family_no_text.Text, fami_pat_no_text.Text, eme.Item(0).emergency_pat_no, eme.Item(0).child_edu_no)
         Dim qw As Integer
         Dim qw1 As Integer
