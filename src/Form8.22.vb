@@ -47,9 +47,8 @@ Partial Public Class Form8
         ' decides whose age drives the projection.
         chifsupptmp = Fam_stru_tblTableAdapter.GetDataBy1(family_no_text.Text, fami_pat_no_text.Text, chiedutmp(0).child_edu_fs_no)
 
-        ' The textbox text is converted implicitly. Empty or non-numeric text throws here, before
-        ' anything further is saved.
-        preuni4_val = preuni4_val_text.Text
+        ' An empty box counts as 0.
+        preuni4_val = box_val(preuni4_val_text.Text)
 
         '(23から生年月日の年と子の年より生年月日3か月を引く)
         month = 23 - chifsupptmp(0).age - 3
@@ -65,7 +64,7 @@ Partial Public Class Form8
         Eme_chi_edu_tblTableAdapter.preuni4_upval_up(preuni4_upval, family_no_text.Text, fami_pat_no_text.Text, chiedutmp(0).emergency_pat_no, chiedutmp(0).child_edu_no)
 
         '幼稚園の合計
-        preuni_all_val.Text = CInt(preuni1_val_text.Text) + CInt(preuni2_val_text.Text) + CInt(preuni3_val_text.Text) + CInt(preuni4_val_text.Text) + CInt(preuni5_val_text.Text) + CInt(preuni6_val_text.Text)
+        preuni_all_val.Text = box_val(preuni1_val_text.Text) + box_val(preuni2_val_text.Text) + box_val(preuni3_val_text.Text) + box_val(preuni4_val_text.Text) + box_val(preuni5_val_text.Text) + box_val(preuni6_val_text.Text)
 
         'データグリッドへ更新
         Eme_chi_edu_tblTableAdapter.preuni_school_val_up(preuni_all_val.Text, family_no_text.Text, fami_pat_no_text.Text, chiedutmp(0).emergency_pat_no, chiedutmp(0).child_edu_no)
