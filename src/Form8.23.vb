@@ -33,8 +33,8 @@ Partial Public Class Form8
 
         Dim fam_stru1 As moneyDataSet.fam_stru_tblDataTable
         fam_stru1 = Fam_stru_tblTableAdapter.GetDataBy1(Me.family_no_text.Text, Me.fami_pat_no_text.Text, aaa(0).child_edu_fs_no)
-        ' CInt throws on blank or non-numeric text and rounds fractional input.
-        Dim value1 As Integer = CInt(Me.preuni5_val_text.Text)
+        ' A blank box counts as 0; fractional input is rounded.
+        Dim value1 As Integer = box_val(Me.preuni5_val_text.Text)
         ' This is a year count derived from the child's age. For example, age 10 gives 23 - 10 - 2
         ' = 11. Ages above 21 give a negative count, which shrinks the value instead of growing
         ' it.
@@ -45,8 +45,8 @@ Partial Public Class Form8
         Dim ages_all2 As Integer = CInt((Convert.ToDouble(1 + (ages / 100)) ^ ages2) * value1)
         Eme_chi_edu_tblTableAdapter.preuni5_upval_up(ages_all2, Me.family_no_text.Text, Me.fami_pat_no_text.Text, aaa(0).emergency_pat_no, aaa(0).child_edu_no)
 
-        ' Sums the six entered values, not the inflated ones. Any blank box throws.
-        Me.preuni_all_val.Text = CInt(Me.preuni1_val_text.Text) + CInt(Me.preuni2_val_text.Text) + CInt(Me.preuni3_val_text.Text) + CInt(Me.preuni4_val_text.Text) + CInt(Me.preuni5_val_text.Text) + CInt(Me.preuni6_val_text.Text)
+        ' Sums the six entered values, not the inflated ones. A blank box counts as 0.
+        Me.preuni_all_val.Text = box_val(Me.preuni1_val_text.Text) + box_val(Me.preuni2_val_text.Text) + box_val(Me.preuni3_val_text.Text) + box_val(Me.preuni4_val_text.Text) + box_val(Me.preuni5_val_text.Text) + box_val(Me.preuni6_val_text.Text)
         Eme_chi_edu_tblTableAdapter.preuni_school_val_up(CInt(Me.preuni_all_val.Text), Me.family_no_text.Text, Me.fami_pat_no_text.Text, aaa(0).emergency_pat_no, aaa(0).child_edu_no)
 
         Dim all_upval As Integer
