@@ -74,18 +74,17 @@ Partial Public Class Form8
         aim24 = aim22 - fam_stru_tbl.Item(0).age - 6
 
         Dim uni1_val3, uni1_val4 As Integer
-        ' Text is converted implicitly, so an empty or non-numeric entry throws here before
-        ' anything is saved.
-        uni1_val3 = uni1_val_text.Text
+        ' An empty box counts as 0.
+        uni1_val3 = box_val(uni1_val_text.Text)
         ' A Decimal raised to an Integer power gives a Double, and storing it in an Integer rounds
         ' to the nearest whole number. For example, 1,000,000 at 2 percent for 7 years is 1.02^7 ×
         ' 1,000,000, which gives 1,148,686.
         uni1_val4 = ((((1 + (edu_up_per / 100)) ^ aim24) * uni1_val3))
         Me.Eme_chi_edu_tblTableAdapter.uni1_upval_up(uni1_val4, family_no_text.Text, fami_pat_no_text.Text, eme_chi_edutbl.Item(0).emergency_pat_no, eme_chi_edutbl.Item(0).child_edu_no)
 
-        ' This total is built from the six entered costs, not the inflated ones. Any empty box
-        ' throws in CInt.
-        uni_all_val.Text = CInt(uni1_val_text.Text) + CInt(uni2_val_text.Text) + CInt(uni3_val_text.Text) + CInt(uni4_val_text.Text) + CInt(uni5_val_text.Text) + CInt(uni6_val_text.Text)
+        ' This total is built from the six entered costs, not the inflated ones. An empty box
+        ' counts as 0.
+        uni_all_val.Text = box_val(uni1_val_text.Text) + box_val(uni2_val_text.Text) + box_val(uni3_val_text.Text) + box_val(uni4_val_text.Text) + box_val(uni5_val_text.Text) + box_val(uni6_val_text.Text)
         Me.Eme_chi_edu_tblTableAdapter.univ_school_val_up(uni_all_val.Text, family_no_text.Text, fami_pat_no_text.Text, eme_chi_edutbl.Item(0).emergency_pat_no, eme_chi_edutbl.Item(0).child_edu_no)
         Dim all_val, upall_val As Integer
 
