@@ -48,9 +48,8 @@ Partial Public Class Form8
             yo = yo + 1
         End If
 
-        ' The conversion from the box's text is implicit, so empty or non-numeric text throws
-        ' here.
-        Dim val As Integer = uni3_val_text.Text
+        ' An empty box counts as 0.
+        Dim val As Integer = box_val(uni3_val_text.Text)
         ' This works out to 19 + yo - age years. For example, yo = 0 and age 10 give b = 9. An
         ' older child can make b negative, which scales the cost down instead of up.
         Dim b As Integer = 23 + yo - dt_fam_stru(0).age - 4
@@ -60,9 +59,8 @@ Partial Public Class Form8
         Dim valup As Integer = (1 + (udper / 100)) ^ b * val
         Eme_chi_edu_tblTableAdapter.uni3_upval_up(valup, family_no_text.Text, fami_pat_no_text.Text, edu(0).emergency_pat_no, edu(0).child_edu_no)
 
-        ' This adds the entered, unprojected values of all six year boxes, so every box must hold
-        ' numeric text.
-        uni_all_val.Text = CInt(uni1_val_text.Text) + CInt(uni2_val_text.Text) + CInt(uni3_val_text.Text) + CInt(uni4_val_text.Text) + CInt(uni5_val_text.Text) + CInt(uni6_val_text.Text)
+        ' This adds the entered, unprojected values of all six year boxes; an empty box counts as 0.
+        uni_all_val.Text = box_val(uni1_val_text.Text) + box_val(uni2_val_text.Text) + box_val(uni3_val_text.Text) + box_val(uni4_val_text.Text) + box_val(uni5_val_text.Text) + box_val(uni6_val_text.Text)
         Eme_chi_edu_tblTableAdapter.univ_school_val_up(uni_all_val.Text, family_no_text.Text, fami_pat_no_text.Text, edu(0).emergency_pat_no, edu(0).child_edu_no)
 
 
