@@ -36,8 +36,8 @@ Partial Public Class Form8
         If eme_chi_edu_tblTable(0).preuni4_val <> 0 Then po = po + 1
         If eme_chi_edu_tblTable(0).preuni5_val <> 0 Then po = po + 1
         If eme_chi_edu_tblTable(0).preuni6_val <> 0 Then po = po + 1
-        ' CInt throws on an empty or non-numeric box.
-        Dim u4 As Integer = CInt(uni4_val_text.Text)
+        ' An empty box counts as 0.
+        Dim u4 As Integer = box_val(uni4_val_text.Text)
         Dim yea As Integer
         Dim un_year As Integer
         ' This reduces to 20 + po - age. With po 0 and age 10, it gives 10 years. It is negative
@@ -50,7 +50,7 @@ Partial Public Class Form8
         Eme_chi_edu_tblTableAdapter.uni4_upval_up(yea, CInt(family_no_text.Text), CInt(fami_pat_no_text.Text), eme_chi_edu_tblTable(0).emergency_pat_no, eme_chi_edu_tblTable(0).child_edu_no)
         ' This sums the six entered values without inflation. Option Strict Off turns the Integer
         ' into text, which the next line parses back.
-        uni_all_val.Text = CInt(uni1_val_text.Text) + CInt(uni2_val_text.Text) + CInt(uni3_val_text.Text) + CInt(uni4_val_text.Text) + CInt(uni5_val_text.Text) + CInt(uni6_val_text.Text)
+        uni_all_val.Text = box_val(uni1_val_text.Text) + box_val(uni2_val_text.Text) + box_val(uni3_val_text.Text) + box_val(uni4_val_text.Text) + box_val(uni5_val_text.Text) + box_val(uni6_val_text.Text)
         Eme_chi_edu_tblTableAdapter.univ_school_val_up(CInt(uni_all_val.Text), CInt(family_no_text.Text), CInt(fami_pat_no_text.Text), eme_chi_edu_tblTable(0).emergency_pat_no, eme_chi_edu_tblTable(0).child_edu_no)
         Dim all_val_eme_chi_edu As Integer
         Dim all_uval_eme_chi_edu As Integer
