@@ -42,9 +42,8 @@ Partial Public Class Form8
         If Eme_chi_edu_tbl(0).preuni6_val <> Nothing Then
             uni_class = uni_class + 1
         End If
-        ' The text is converted implicitly, so empty or non-numeric input throws here. Nothing has
-        ' been projected by that point, although the save above has already run.
-        Dim uni5_val As Integer = uni5_val_text.Text
+        ' An empty box counts as 0.
+        Dim uni5_val As Integer = box_val(uni5_val_text.Text)
         Dim uni5_upval As Integer
         ' This works out to 21 + uni_class - age. For example, age 10 with uni_class 0 gives 11
         ' years. A child older than that gives a negative exponent, which shrinks the cost.
@@ -54,9 +53,9 @@ Partial Public Class Form8
         ' overflow.
         uni5_upval = ((1 + recent_edu_per / 100) ^ (currentyear)) * uni5_val
         Eme_chi_edu_tblTableAdapter.uni5_upval_up(uni5_upval, family_no_text.Text, fami_pat_no_text.Text, Eme_chi_edu_tbl(0).emergency_pat_no, Eme_chi_edu_tbl(0).child_edu_no)
-        ' The total is built from the six textboxes, not from the stored row. Every box must hold
-        ' an integer.
-        uni_all_val.Text = CInt(uni1_val_text.Text) + CInt(uni2_val_text.Text) + CInt(uni3_val_text.Text) + CInt(uni4_val_text.Text) + CInt(uni5_val_text.Text) + CInt(uni6_val_text.Text)
+        ' The total is built from the six textboxes, not from the stored row. An empty box counts
+        ' as 0.
+        uni_all_val.Text = box_val(uni1_val_text.Text) + box_val(uni2_val_text.Text) + box_val(uni3_val_text.Text) + box_val(uni4_val_text.Text) + box_val(uni5_val_text.Text) + box_val(uni6_val_text.Text)
         Eme_chi_edu_tblTableAdapter.univ_school_val_up(uni_all_val.Text, family_no_text.Text, fami_pat_no_text.Text, Eme_chi_edu_tbl(0).emergency_pat_no, Eme_chi_edu_tbl(0).child_edu_no)
 
         Dim chi_edu_all_val As Integer
