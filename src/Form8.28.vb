@@ -62,9 +62,8 @@ Partial Public Class Form8
             edu_no = edu_no + 1
         End If
         Dim uni6_val As Integer = 0
-        ' Implicit conversion from text: an empty or non-numeric entry throws
-        ' InvalidCastException, and a fractional entry is rounded to a whole number.
-        uni6_val = uni6_val_text.Text
+        ' An empty box counts as 0, and a fractional entry is rounded to a whole number.
+        uni6_val = box_val(uni6_val_text.Text)
         Dim uni6up_val As Integer = 0
         Dim per_num As Integer = 0
         ' Years of growth, 22 + edu_no - age. Example: edu_no 0 and age 10 give 12. An age above
@@ -78,10 +77,10 @@ Partial Public Class Form8
         ' stale until the Fill further down.
         Eme_chi_edu_tblTableAdapter.uni6_upval_up(uni6up_val, family_no_text.Text, fami_pat_no_text.Text, emechiedutbl_dt(0).emergency_pat_no, emechiedutbl_dt(0).child_edu_no)
 
-        ' Sums all six year boxes; any empty or non-numeric box throws here. The label holds the
+        ' Sums all six year boxes; an empty box counts as 0. The label holds the
         ' result as text, and that text is what gets saved next.
-        uni_all_val.Text = CInt(uni1_val_text.Text) + CInt(uni2_val_text.Text) + CInt(uni3_val_text.Text) + _
-            CInt(uni4_val_text.Text) + CInt(uni5_val_text.Text) + CInt(uni6_val_text.Text)
+        uni_all_val.Text = box_val(uni1_val_text.Text) + box_val(uni2_val_text.Text) + box_val(uni3_val_text.Text) + _
+            box_val(uni4_val_text.Text) + box_val(uni5_val_text.Text) + box_val(uni6_val_text.Text)
 
         Eme_chi_edu_tblTableAdapter.univ_school_val_up(uni_all_val.Text, family_no_text.Text, fami_pat_no_text.Text, emechiedutbl_dt(0).emergency_pat_no, emechiedutbl_dt(0).child_edu_no)
 
