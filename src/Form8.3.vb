@@ -28,9 +28,8 @@ Partial Public Class Form8
         ' projection interval.
         pt_data4 = Fam_stru_tblTableAdapter.GetDataBy1(family_no_text.Text, fami_pat_no_text.Text, pt_data1(0).child_edu_fs_no)
         Dim kind3_interval As Integer
-        ' Implicit string-to-Integer conversion. A blank or non-numeric entry throws before
-        ' anything is projected.
-        Dim kind3_val As Integer = kind3_val_text.Text
+        ' An empty box counts as 0.
+        Dim kind3_val As Integer = box_val(kind3_val_text.Text)
         Dim kind3_upval As Integer
 
         ' Works out as 2 - age. For example, age 0 gives 2 years and age 2 gives 0, which leaves
@@ -44,9 +43,9 @@ Partial Public Class Form8
 
         ' Writes only kind3_upval. The other year projections are stored as they already are.
         Eme_chi_edu_tblTableAdapter.kind3_upval_up(CDec(kind3_upval), family_no_text.Text, fami_pat_no_text.Text, pt_data1(0).emergency_pat_no, pt_data1(0).child_edu_no)
-        ' Adds the six kindergarten years from the text boxes, not from the database. Every box
-        ' must hold a whole number, or CInt throws.
-        kind_all_val.Text = CInt(kind1_val_text.Text) + CInt(kind2_val_text.Text) + CInt(kind3_val_text.Text) + CInt(kind4_val_text.Text) + CInt(kind5_val_text.Text) + CInt(kind6_val_text.Text)
+        ' Adds the six kindergarten years from the text boxes, not from the database. An empty box
+        ' counts as 0.
+        kind_all_val.Text = box_val(kind1_val_text.Text) + box_val(kind2_val_text.Text) + box_val(kind3_val_text.Text) + box_val(kind4_val_text.Text) + box_val(kind5_val_text.Text) + box_val(kind6_val_text.Text)
         Eme_chi_edu_tblTableAdapter.kind_school_val_up(kind_all_val.Text, family_no_text.Text, fami_pat_no_text.Text, pt_data1(0).emergency_pat_no, pt_data1(0).child_edu_no) ' 顯示更動過的消費項目的總和
         Dim chi_edu_all_val As Integer
         Dim chi_edu_all_upval As Integer
