@@ -32,8 +32,8 @@ Partial Public Class Form8
         fam_stru_age_val = Fam_stru_tblTableAdapter.GetDataBy1(family_no_text.Text, fami_pat_no_text.Text, eme_chi_edu_flag(0).child_edu_fs_no)
 
         Dim kind4_val_now As Integer
-        ' The implicit string-to-Integer conversion throws on empty or non-numeric text.
-        kind4_val_now = kind4_val_text.Text
+        ' An empty box counts as 0.
+        kind4_val_now = box_val(kind4_val_text.Text)
         Dim kind4_val_up As Integer
         Dim up_time As Integer
 
@@ -49,9 +49,9 @@ Partial Public Class Form8
         'update sql command
         Eme_chi_edu_tblTableAdapter.kind4_upval_up(kind4_val_up, family_no_text.Text, fami_pat_no_text.Text, eme_chi_edu_flag(0).emergency_pat_no, eme_chi_edu_flag(0).child_edu_no)
 
-        ' The stage total is taken from the six text boxes, not from the database. An empty or
-        ' non-numeric box makes CInt throw.
-        kind_all_val.Text = CInt(kind1_val_text.Text) + CInt(kind2_val_text.Text) + CInt(kind3_val_text.Text) + CInt(kind4_val_text.Text) + CInt(kind5_val_text.Text) + CInt(kind6_val_text.Text)
+        ' The stage total is taken from the six text boxes, not from the database. An empty box
+        ' counts as 0.
+        kind_all_val.Text = box_val(kind1_val_text.Text) + box_val(kind2_val_text.Text) + box_val(kind3_val_text.Text) + box_val(kind4_val_text.Text) + box_val(kind5_val_text.Text) + box_val(kind6_val_text.Text)
 
         Eme_chi_edu_tblTableAdapter.kind_school_val_up(kind_all_val.Text, family_no_text.Text, fami_pat_no_text.Text, eme_chi_edu_flag(0).emergency_pat_no, eme_chi_edu_flag(0).child_edu_no)
 
