@@ -29,9 +29,8 @@ Partial Public Class Form8
         increase_budget_pay_per = increase_budget_pay(0).education_up_per
         '----学校---------------------------------------------------------------------------------------------------------------
         val_date_inc = Me.Fam_stru_tblTableAdapter.GetDataBy1(Me.family_no_text.Text, Me.fami_pat_no_text.Text, dd(0).child_edu_fs_no)
-        ' The text is converted to Integer implicitly, so empty or non-numeric input throws
-        ' InvalidCastException. Text with a fraction is rounded.
-        increase_budget_per_val = Me.kind6_val_text.Text
+        ' An empty box counts as 0. Text with a fraction is rounded.
+        increase_budget_per_val = box_val(Me.kind6_val_text.Text)
         ' This is the number of years the cost is raised. A child aged 3 gives 6 - 3 - 1 = 2. An
         ' age of 5 gives 0 and leaves the value unchanged, and an older age gives a negative
         ' count, which lowers it.
@@ -42,9 +41,8 @@ Partial Public Class Form8
         ' The row is keyed by the first row of the earlier query, so that query must return the
         ' row shown on this form first.
         Me.Eme_chi_edu_tblTableAdapter.kind6_upval_up(kk_school_val, Me.family_no_text.Text, Me.fami_pat_no_text.Text, dd(0).emergency_pat_no, dd(0).child_edu_no)
-        ' This sum uses the entered amounts, not the raised ones. Every box must hold a number, or
-        ' CInt throws.
-        Me.kind_all_val.Text = CInt(Me.kind1_val_text.Text) + CInt(Me.kind2_val_text.Text) + CInt(Me.kind3_val_text.Text) + CInt(Me.kind4_val_text.Text) + CInt(Me.kind5_val_text.Text) + CInt(Me.kind6_val_text.Text)
+        ' This sum uses the entered amounts, not the raised ones. An empty box counts as 0.
+        Me.kind_all_val.Text = box_val(Me.kind1_val_text.Text) + box_val(Me.kind2_val_text.Text) + box_val(Me.kind3_val_text.Text) + box_val(Me.kind4_val_text.Text) + box_val(Me.kind5_val_text.Text) + box_val(Me.kind6_val_text.Text)
         Me.Eme_chi_edu_tblTableAdapter.kind_school_val_up(Me.kind_all_val.Text, Me.family_no_text.Text, Me.fami_pat_no_text.Text, dd(0).emergency_pat_no, dd(0).child_edu_no)
 
 
