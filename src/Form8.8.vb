@@ -19,8 +19,8 @@ Partial Public Class Form8
         Dim edu_per As Decimal = tbl_p.Item(0).education_up_per
 
         Dim this_struc_tbl As moneyDataSet.fam_stru_tblDataTable = Me.Fam_stru_tblTableAdapter.GetDataBy1(Me.family_no_text.Text, Me.fami_pat_no_text.Text, el2_tbl.Item(0).child_edu_fs_no)
-        ' A blank or non-numeric entry throws InvalidCastException on this implicit conversion.
-        Dim ele2_val As Integer = Me.ele2_val_text.Text
+        ' An empty box counts as 0.
+        Dim ele2_val As Integer = box_val(Me.ele2_val_text.Text)
 
         Dim up_pat_edu_val As Integer
         ' Years of growth are (12 - age) - 5, that is 7 - age. Example: age 3 gives 4 years, age 7
@@ -36,9 +36,9 @@ Partial Public Class Form8
         Me.Eme_chi_edu_tblTableAdapter.ele2_upval_up(up_pat_edu_val, Me.family_no_text.Text, Me.fami_pat_no_text.Text, el2_tbl.Item(0).emergency_pat_no, el2_tbl.Item(0).child_edu_no)
 
         '支出合計
-        Me.ele_all_val.Text = CInt(Me.ele1_val_text.Text) + CInt(Me.ele2_val_text.Text) + CInt(Me.ele3_val_text.Text) + CInt(Me.ele4_val_text.Text) + CInt(Me.ele5_val_text.Text) + CInt(Me.ele6_val_text.Text)
-        ' The six ele fields are summed into the school-stage total. A blank box among them throws
-        ' on CInt.
+        Me.ele_all_val.Text = box_val(Me.ele1_val_text.Text) + box_val(Me.ele2_val_text.Text) + box_val(Me.ele3_val_text.Text) + box_val(Me.ele4_val_text.Text) + box_val(Me.ele5_val_text.Text) + box_val(Me.ele6_val_text.Text)
+        ' The six ele fields are summed into the school-stage total. A blank box among them counts
+        ' as 0.
         Me.Eme_chi_edu_tblTableAdapter.ele_school_val_up(Me.ele_all_val.Text, Me.family_no_text.Text, Me.fami_pat_no_text.Text, el2_tbl.Item(0).emergency_pat_no, el2_tbl.Item(0).child_edu_no)
 
         Dim temp_total_val_up As Integer
