@@ -30,9 +30,8 @@ Partial Public Class Form8
         pct = CDec(chieduDataTable3(0).education_up_per)
         ' child_edu_fs_no selects the family-structure row whose age drives the projection.
         famstruDataTable = Me.Fam_stru_tblTableAdapter.GetDataBy1(Me.family_no_text.Text, Me.fami_pat_no_text.Text, chieduDataTable1(0).child_edu_fs_no)
-        ' Implicit String-to-Integer conversion; blank or non-numeric text throws
-        ' InvalidCastException after the save above has already run.
-        Value = Me.ele3_val_text.Text
+        ' An empty box counts as 0.
+        Value = box_val(Me.ele3_val_text.Text)
         ' Years of inflation applied: 8 minus the child's age. Age 5 gives 3 years; age 8 gives 0,
         ' so the value is stored unchanged. An age above 8 gives a negative exponent, which
         ' shrinks the stored value below the entered one.
@@ -41,9 +40,8 @@ Partial Public Class Form8
         ' rounds to 106121. A result above Integer.MaxValue throws OverflowException.
         Value2 = CInt(Value * (((1 + pct / 100) ^ Value3)))
         Me.Eme_chi_edu_tblTableAdapter.ele3_upval_up(Value2, Me.family_no_text.Text, Me.fami_pat_no_text.Text, chieduDataTable1(0).emergency_pat_no, chieduDataTable1(0).child_edu_no)
-        ' All six elementary boxes must hold numbers; any blank box throws here, after the
-        ' projected value has been stored.
-        Me.ele_all_val.Text = CInt(Me.ele1_val_text.Text) + CInt(Me.ele2_val_text.Text) + CInt(Me.ele3_val_text.Text) + CInt(Me.ele4_val_text.Text) + CInt(Me.ele5_val_text.Text) + CInt(Me.ele6_val_text.Text)
+        ' A blank elementary box counts as 0.
+        Me.ele_all_val.Text = box_val(Me.ele1_val_text.Text) + box_val(Me.ele2_val_text.Text) + box_val(Me.ele3_val_text.Text) + box_val(Me.ele4_val_text.Text) + box_val(Me.ele5_val_text.Text) + box_val(Me.ele6_val_text.Text)
         Me.Eme_chi_edu_tblTableAdapter.ele_school_val_up(Me.ele_all_val.Text, Me.family_no_text.Text, Me.fami_pat_no_text.Text, chieduDataTable1(0).emergency_pat_no, chieduDataTable1(0).child_edu_no)
         Dim childeduDataTable4 As MONEY_BALANCE_PLANNING.moneyDataSet.eme_chi_edu_tblDataTable
         Dim val As Integer
