@@ -11,12 +11,12 @@ Partial Public Class Form8
         Dim edu_up_per As Decimal = increase_budget_pay_tbl(0).education_up_per
         Dim fam_stru_tbl As moneyDataSet.fam_stru_tblDataTable = Fam_stru_tblTableAdapter.GetDataBy1(family_no_text.Text, fami_pat_no_text.Text, eme_chi_edu_tbl(0).child_edu_fs_no)
 
-        Dim preuni6_val As Integer = CInt(preuni6_val_text.Text)
+        Dim preuni6_val As Integer = box_val(preuni6_val_text.Text)
         Dim up_year As Integer = 23 - fam_stru_tbl(0).age - 1
         Dim preuni6_upval As Integer = CInt((Convert.ToDouble(1 + (edu_up_per / 100)) ^ up_year) * preuni6_val)
         Eme_chi_edu_tblTableAdapter.preuni6_upval_up(preuni6_upval, family_no_text.Text, fami_pat_no_text.Text, eme_chi_edu_tbl(0).emergency_pat_no, eme_chi_edu_tbl(0).child_edu_no)
 
-        preuni_all_val.Text = CInt(preuni1_val_text.Text) + CInt(preuni2_val_text.Text) + CInt(preuni3_val_text.Text) + CInt(preuni4_val_text.Text) + CInt(preuni5_val_text.Text) + CInt(preuni6_val_text.Text)
+        preuni_all_val.Text = box_val(preuni1_val_text.Text) + box_val(preuni2_val_text.Text) + box_val(preuni3_val_text.Text) + box_val(preuni4_val_text.Text) + box_val(preuni5_val_text.Text) + box_val(preuni6_val_text.Text)
         Eme_chi_edu_tblTableAdapter.preuni_school_val_up(CInt(preuni_all_val.Text), family_no_text.Text, fami_pat_no_text.Text, eme_chi_edu_tbl(0).emergency_pat_no, eme_chi_edu_tbl(0).child_edu_no)
 
         eme_chi_edu_all_up(eme_chi_edu_tbl(0).emergency_pat_no, eme_chi_edu_tbl(0).child_edu_no)
@@ -40,12 +40,12 @@ Partial Public Class Form8
         If eme_chi_edu_tbl(0).preuni5_val <> 0 Then yo = yo + 1
         If eme_chi_edu_tbl(0).preuni6_val <> 0 Then yo = yo + 1
 
-        Dim uni2_val As Integer = CInt(uni2_val_text.Text)
+        Dim uni2_val As Integer = box_val(uni2_val_text.Text)
         Dim up_year As Integer = 23 + yo - fam_stru_tbl(0).age - 5
         Dim uni2_upval As Integer = (1 + (edu_up_per / 100)) ^ up_year * uni2_val
         Eme_chi_edu_tblTableAdapter.uni2_upval_up(uni2_upval, family_no_text.Text, fami_pat_no_text.Text, eme_chi_edu_tbl(0).emergency_pat_no, eme_chi_edu_tbl(0).child_edu_no)
 
-        uni_all_val.Text = CInt(uni1_val_text.Text) + CInt(uni2_val_text.Text) + CInt(uni3_val_text.Text) + CInt(uni4_val_text.Text) + CInt(uni5_val_text.Text) + CInt(uni6_val_text.Text)
+        uni_all_val.Text = box_val(uni1_val_text.Text) + box_val(uni2_val_text.Text) + box_val(uni3_val_text.Text) + box_val(uni4_val_text.Text) + box_val(uni5_val_text.Text) + box_val(uni6_val_text.Text)
         Eme_chi_edu_tblTableAdapter.univ_school_val_up(uni_all_val.Text, family_no_text.Text, fami_pat_no_text.Text, eme_chi_edu_tbl(0).emergency_pat_no, eme_chi_edu_tbl(0).child_edu_no)
 
         eme_chi_edu_all_up(eme_chi_edu_tbl(0).emergency_pat_no, eme_chi_edu_tbl(0).child_edu_no)
