@@ -27,8 +27,7 @@ Partial Public Class Form8
     ''' <summary>
     ''' Saves the edited record, stores the projected first kindergarten-year cost, the kindergarten
     ''' subtotal and the overall totals, then reloads this form's table and the main screen's tables
-    ''' for the same status. Every CInt on a text box throws if that box is empty or not a whole
-    ''' number.
+    ''' for the same status. An empty amount box counts as 0.
     ''' </summary>
     Private Sub kind1_val_text_Validated(sender As Object, e As EventArgs) Handles kind1_val_text.Validated
 
@@ -58,7 +57,7 @@ Partial Public Class Form8
         Dim cust_data2 As moneyDataSet.fam_stru_tblDataTable = Fam_stru_tblTableAdapter.GetDataBy1(CInt(family_no_text.Text), CInt(fami_pat_no_text.Text), cust_data(0).child_edu_fs_no)
         '計算
         '加入時項目１の金額
-        Dim val1 As Integer = CInt(kind1_val_text.Text)
+        Dim val1 As Integer = box_val(kind1_val_text.Text)
 
         Dim resval1 As Integer
         Dim year As Integer = 6 - cust_data2(0).age - 6
@@ -69,8 +68,8 @@ Partial Public Class Form8
         '算出金額を記録
         Eme_chi_edu_tblTableAdapter.kind1_upval_up(resval1, CInt(family_no_text.Text), CInt(fami_pat_no_text.Text), cust_data(0).emergency_pat_no, cust_data(0).child_edu_no)
         '記録後項目１の金額を表示
-        kind_all_val.Text = CInt(kind1_val_text.Text) + CInt(kind2_val_text.Text) + CInt(kind3_val_text.Text) + CInt(kind4_val_text.Text) + CInt(kind5_val_text.Text) + CInt(kind6_val_text.Text)
-        ' Adds the six kindergarten boxes, so each must hold a whole number. The label's text is
+        kind_all_val.Text = box_val(kind1_val_text.Text) + box_val(kind2_val_text.Text) + box_val(kind3_val_text.Text) + box_val(kind4_val_text.Text) + box_val(kind5_val_text.Text) + box_val(kind6_val_text.Text)
+        ' Adds the six kindergarten boxes; an empty box counts as 0. The label's text is
         ' read back as the subtotal that is stored.
         Eme_chi_edu_tblTableAdapter.kind_school_val_up(CInt(kind_all_val.Text), CInt(family_no_text.Text), CInt(fami_pat_no_text.Text), CInt(status_type.Text), cust_data(0).child_edu_no)
 
