@@ -45,9 +45,8 @@ Partial Public Class Form8
 
         Dim famsDataTable As MoneyDataSet.fam_stru_tblDataTable
         famsDataTable = Fam_stru_tblTableAdapter.GetDataBy1(family_no_text.Text, fami_pat_no_text.Text, eme_edu_dataTable(0).child_edu_fs_no)
-        ' The text is converted implicitly. Non-numeric or empty input throws InvalidCastException
-        ' here, after the save above has already happened.
-        Dim dubs As Integer = kind5_val_text.Text
+        ' An empty box counts as 0.
+        Dim dubs As Integer = box_val(kind5_val_text.Text)
         Dim yers As Integer
         ' This reduces to 4 minus the child's age. Age 1 gives 3 years of growth and age 4 gives
         ' 0, which leaves the cost unchanged. Ages above 4 give a negative exponent, which shrinks
@@ -62,9 +61,9 @@ Partial Public Class Form8
         ' kind5_upval.
         Eme_chi_edu_tblTableAdapter.kind5_upval_up(yers, family_no_text.Text, fami_pat_no_text.Text, eme_edu_dataTable(0).emergency_pat_no, eme_edu_dataTable(0).child_edu_no)
 
-        ' This uses CInt on all six boxes, so any empty or non-numeric box throws. The Integer sum
+        ' An empty box among the six counts as 0. The Integer sum
         ' is shown as text, and that text is what gets saved as the preschool total.
-        kind_all_val.Text = CInt(kind1_val_text.Text) + CInt(kind2_val_text.Text) + CInt(kind3_val_text.Text) + CInt(kind4_val_text.Text) + CInt(kind5_val_text.Text) + CInt(kind6_val_text.Text)
+        kind_all_val.Text = box_val(kind1_val_text.Text) + box_val(kind2_val_text.Text) + box_val(kind3_val_text.Text) + box_val(kind4_val_text.Text) + box_val(kind5_val_text.Text) + box_val(kind6_val_text.Text)
         Eme_chi_edu_tblTableAdapter.kind_school_val_up(kind_all_val.Text, family_no_text.Text, fami_pat_no_text.Text, eme_edu_dataTable(0).emergency_pat_no, eme_edu_dataTable(0).child_edu_no)
 
 
