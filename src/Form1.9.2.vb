@@ -717,18 +717,21 @@ Partial Public Class Form1
 
                     Dim sd As String = book_.Name.ToString()
                     ' Polls the workbook name every 500 ms and calls DoEvents so this form keeps
-                    ' handling its messages while Excel is open. The loop ends only when the name
-                    ' reads empty or an exception is raised; an exception goes to the Catch and
-                    ' then to the Finally.
+                    ' handling its messages while Excel is open. The loop ends when the name
+                    ' reads empty or the book can no longer be read.
                     Do Until sd = ""
-                        sd = book_.Name.ToString()
+                        Try
+                            sd = book_.Name.ToString()
+                        Catch comEx As System.Runtime.InteropServices.COMException
+                            sd = ""
+                        End Try
                         Application.DoEvents()  '他のイベントを処理する
                         System.Threading.Thread.Sleep(500)
                     Loop
                     '-------------------------------------------------------
                 Catch ex As Exception
+                    MsgBox(ex.Message)
                 Finally
-                    ' The Catch is empty, so a failure shows no message; this call still runs.
                     obj.ExcelKill()
                 End Try
             End With
