@@ -47,11 +47,17 @@ Partial Public Class Form1
 
             Dim msg As String = books.Name.ToString
             Do Until msg = ""
-                msg = books.Name.ToString
+                Try
+                    msg = books.Name.ToString
+                Catch comEx As System.Runtime.InteropServices.COMException
+                    msg = ""
+                End Try
                 System.Windows.Forms.Application.DoEvents()
                 System.Threading.Thread.Sleep(500)
             Loop
         Catch ex As Exception
+            prog.Close()
+            MsgBox(ex.Message)
         Finally
             obj.ExcelKill()
         End Try
