@@ -199,6 +199,26 @@ Public Class ReportsTests
     End Sub
 
     <Fact>
+    Public Sub CashFlow_on_the_client_emergency_tab_counts_the_yearly_rows_of_two_houses()
+        '本人万が一の住宅：1 は基準年（予定 0 年後）から返済 100、2 は予定 2 年後（2026 年）から返済 50
+        Exec("INSERT INTO eme_house_tbl (family_no, fami_pat_no, emergency_pat_no, house_no, sche_year) VALUES (1, 1, 1, 1, 0)")
+        Exec("INSERT INTO eme_house_tbl (family_no, fami_pat_no, emergency_pat_no, house_no, sche_year) VALUES (1, 1, 1, 2, 2)")
+        For y As Integer = 2024 To 2027
+            Exec("INSERT INTO eme_houseyear_tbl (family_no, fami_pat_no, house_no, emergency_no, [year], loan_val, insurance, pf_ce_all, property_tax, aid_val, house_all, house_oth, down_payment) VALUES (1, 1, 1, 1, " & y & ", 100, 0, 0, 0, 0, 100, 0, 0)")
+            If y >= 2026 Then Exec("INSERT INTO eme_houseyear_tbl (family_no, fami_pat_no, house_no, emergency_no, [year], loan_val, insurance, pf_ce_all, property_tax, aid_val, house_all, house_oth, down_payment) VALUES (1, 1, 2, 1, " & y & ", 50, 0, 0, 0, 0, 50, 0, 0)")
+        Next
+        Dim f = OpenForm1()
+        f.main_program_tabcontrol.SelectedTab = f.maineme_future_lifeeve_tab
+        Application.DoEvents()
+        f.cash_flow_btn.PerformClick()
+
+        Dim doc = Book("cash_flow_s1.xls")
+        Assert.Equal("100", Cell(doc, 1, 28, 6))     '住居費 2024 年
+        Assert.Equal("150", Cell(doc, 1, 28, 8))     '2026 年は 2 軒
+        Assert.Equal("17800", Cell(doc, 1, 37, 6))   '残り期間の支出：生活費 300 × 58 年 + 住宅 1 の返済 400
+    End Sub
+
+    <Fact>
     Public Sub Cover_writes_the_family_and_pattern_heading()
         Dim f = OpenForm1()
         f.Cover_btn.PerformClick()
