@@ -770,10 +770,10 @@ Partial Public Class Form21
             lastostok3_gain(0) = 0
             lastostok3_gain_ibu(0) = 0
             ' Row 25's first column shows only the ④ moves, because no earlier year exists to earn
-            ' interest. Row 26 starts at 0.
+            ' interest. Row 26 starts with them too.
             dg_f.Item(0, 24).Value = sum_of_lastostok3_use(0) + spending_point_r2i_maxv(0) + spending_point_r2i_val(0)
             dg_f.Item(0, 25).Value = lastostok3_gain(0) + spending_point_r2i_runv(0) + spending_point_i2ir_valv(0)
-            dg_f.Item(0, 26).Value = 0
+            dg_f.Item(0, 26).Value = spending_point_r2i_runv(0) + spending_point_i2ir_valv(0)
         Else
             sum_of_lastostok3_use(0) = 0
             sum_of_lastostok3_ibu(0) = 0 + spending_point_r2i_maxv(0) + spending_point_r2i_val(0)
@@ -781,10 +781,10 @@ Partial Public Class Form21
             lastostok3_gain_ibu(0) = 0
             dg_f.Item(0, 24).Value = sum_of_lastostok3_use(0) + spending_point_r2i_maxv(0) + spending_point_r2i_val(0)
             dg_f.Item(0, 25).Value = lastostok3_gain(0) + spending_point_r2i_runv(0) + spending_point_i2ir_valv(0)
-            dg_f.Item(0, 26).Value = 0
+            dg_f.Item(0, 26).Value = spending_point_r2i_runv(0) + spending_point_i2ir_valv(0)
         End If
 
-        Dim tolt_kizon_uridashi As Double
+        Dim tolt_kizon_uridashi As Double = spending_point_r2i_runv(0) + spending_point_i2ir_valv(0)
 
         For i = baseStartYear + 1 To baseFinYear Step 1
             Dim yearv, yeara As Integer
@@ -804,9 +804,8 @@ Partial Public Class Form21
             lastostok3_gain_ibu(yearv) = lastostok3_gain(yearv)
             dg_f.Item(yearv, 24).Value = System.Math.Round(sum_of_lastostok3_use(yearv), 0, MidpointRounding.AwayFromZero)
             dg_f.Item(yearv, 25).Value = System.Math.Round(lastostok3_gain(yearv), 0, MidpointRounding.AwayFromZero)
-            ' Row 26 accumulates from the second column on: each year's interest plus the ④
-            ' inflows and the ④ outflows, which are negative. The first column's ④ moves appear in
-            ' row 25 but are never part of this total.
+            ' Row 26 starts from the first column's ④ moves and accumulates from the second column
+            ' on: each year's interest plus the ④ inflows and the ④ outflows, which are negative.
             tolt_kizon_uridashi = tolt_kizon_uridashi + carp + spending_point_r2i_runv(yearv) + spending_point_i2ir_valv(yearv)
             dg_f.Item(yearv, 26).Value = System.Math.Round(tolt_kizon_uridashi, 0, MidpointRounding.AwayFromZero)
 
