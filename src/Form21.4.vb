@@ -758,7 +758,7 @@ Partial Public Class Form21
                     ' Row 25 in column 0 shows only the net moves into and out of ④. No interest
                     ' exists yet.
                     dg_f.Item(0, 25).Value = fin_inc3(0) + to_val4(0) + from_val4(0)
-                    dg_f.Item(0, 26).Value = 0
+                    dg_f.Item(0, 26).Value = to_val4(0) + from_val4(0)
                 Else
                     fin_value3(0) = 0
                     fin_value3y(0) = 0 + reinterval3(0) + from_val3(0)
@@ -766,10 +766,10 @@ Partial Public Class Form21
                     fin_inc3y(0) = 0
                     dg_f.Item(0, 24).Value = fin_value3(0) + reinterval3(0) + from_val3(0)
                     dg_f.Item(0, 25).Value = fin_inc3(0) + to_val4(0) + from_val4(0)
-                    dg_f.Item(0, 26).Value = 0
+                    dg_f.Item(0, 26).Value = to_val4(0) + from_val4(0)
                 End If
                 Dim k33 As Double
-                Dim insase As Double
+                Dim insase As Double = to_val4(0) + from_val4(0)
                 For k33 = basea + 1 To last_year
                     Dim fin_inc_val3, fin_asset_inc_val3 As Double
                     flg = k33 - basea
@@ -785,9 +785,9 @@ Partial Public Class Form21
                     fin_inc3y(flg) = fin_inc3(flg)
                     dg_f.Item(flg, 24).Value = Math.Round(fin_value3(flg), 0, MidpointRounding.AwayFromZero)
                     dg_f.Item(flg, 25).Value = Math.Round(fin_inc3(flg), 0, MidpointRounding.AwayFromZero)
-                    ' Row 26 is a running total from column 1 onward: each year's interest on ③
-                    ' plus moves into and out of ④ are added to what came before. insase starts at
-                    ' zero and column 0 of row 26 is set to 0.
+                    ' Row 26 is a running total: from column 1 onward each year's interest on ③
+                    ' plus moves into and out of ④ are added to what came before. insase and
+                    ' column 0 of row 26 start at column 0's moves into and out of ④.
                     insase = insase + fin_asset_inc_val3 + to_val4(flg) + from_val4(flg)
                     dg_f.Item(flg, 26).Value = Math.Round(insase, 0, MidpointRounding.AwayFromZero)
                 Next
