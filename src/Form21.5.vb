@@ -1241,12 +1241,12 @@ Partial Public Class Form21
             or_main_exp_cash_m2(0) = get_cash_flow2
             cash_to_val2(0) = get_cash_flow2 + or_main_exp_cash_val2_0(0) + or_main_exp_cash3(0)
             or_main_exp_cash_m3(0) = 0
-            ' Rows 25 and 26 start from zero in the first year, and row 26 shows 0 there. Row 25
-            ' still shows the first-year moves for account ④.
+            ' Account ③'s return starts from zero in the first year, so rows 25 and 26 show only
+            ' the first-year moves for account ④ there.
             cash_to_val3(0) = 0
             dg_f.Item(0, 24).Value = (or_main_exp_cash_m2(0) + or_main_exp_cash_val2_0(0) + or_main_exp_cash3(0))
             dg_f.Item(0, 25).Value = (or_main_exp_cash_m3(0) + or_main_exp_cash4(0) + or_main_exp_cash6(0))
-            dg_f.Item(0, 26).Value = (0)
+            dg_f.Item(0, 26).Value = (or_main_exp_cash4(0) + or_main_exp_cash6(0))
 
         Else
 
@@ -1256,14 +1256,14 @@ Partial Public Class Form21
             cash_to_val3(0) = 0
             dg_f.Item(0, 24).Value = (or_main_exp_cash_m2(0) + or_main_exp_cash_val2_0(0) + or_main_exp_cash3(0))
             dg_f.Item(0, 25).Value = (or_main_exp_cash_m3(0) + or_main_exp_cash4(0) + or_main_exp_cash6(0))
-            dg_f.Item(0, 26).Value = (0)
+            dg_f.Item(0, 26).Value = (or_main_exp_cash4(0) + or_main_exp_cash6(0))
 
         End If
 
 
         Dim exp_cash_from_com As Double
         Dim exp_cash_from_065 As Double
-        Dim total_exp_ind As Double
+        Dim total_exp_ind As Double = or_main_exp_cash4(0) + or_main_exp_cash6(0)
 
         For year_i = base_year + 1 To last_year
 
@@ -1285,9 +1285,9 @@ Partial Public Class Form21
             dg_f.Item(y_sub_m, 24).Value = (Math.Round(or_main_exp_cash_m2(y_sub_m), 0, MidpointRounding.AwayFromZero))
             dg_f.Item(y_sub_m, 25).Value = (Math.Round(or_main_exp_cash_m3(y_sub_m), 0, MidpointRounding.AwayFromZero))
 
-            ' Row 26 is a running total from the second year on: each year's return on account ③
-            ' plus that year's moves into and out of account ④. Returns of 100,000 for three years
-            ' with no moves show 100,000, 200,000, 300,000.
+            ' Row 26 is a running total from the first year's ④ moves on: each later year adds its
+            ' return on account ③ plus that year's moves into and out of account ④. Returns of
+            ' 100,000 for three years with no moves show 100,000, 200,000, 300,000.
             total_exp_ind = total_exp_ind + exp_cash_from_065 + or_main_exp_cash4(y_sub_m) + or_main_exp_cash6(y_sub_m)
             dg_f.Item(y_sub_m, 26).Value = (Math.Round((total_exp_ind), 0, MidpointRounding.AwayFromZero))
 
