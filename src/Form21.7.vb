@@ -669,9 +669,9 @@ Partial Public Class Form21
                 Next
             End If
         Next
-        Dim ans_per28 As Double
+        Dim ans_per28 As Double = ans27(0) + ans30(0)
         Dim num54 As Integer? = Fin_asset_tbl1TableAdapter.sum_val(CType(Me.family_no_text.Text, Global.System.Nullable(Of Integer)), CType(Me.fami_pat_no_text.Text, Global.System.Nullable(Of Integer)), "③")
-        ' Year 0 has no yield, so rows 25 and 26 hold only the ④ transfers and 0.
+        ' Year 0 has no yield, so rows 25 and 26 hold only the ④ transfers.
         If num54 > 0 Then
             ans33(0) = num54
             ans35(0) = num54 + ans17(0) + ans22(0)
@@ -679,7 +679,7 @@ Partial Public Class Form21
             ans21(0) = 0
             Me.dg_f.Item(0, 24).Value = ans33(0) + ans17(0) + ans22(0)
             Me.dg_f.Item(0, 25).Value = (ans36(0) + ans27(0) + ans30(0))
-            Me.dg_f.Item(0, 26).Value = 0
+            Me.dg_f.Item(0, 26).Value = ans27(0) + ans30(0)
         Else
             ans33(0) = 0
             ans35(0) = 0 + ans17(0) + ans22(0)
@@ -687,7 +687,7 @@ Partial Public Class Form21
             ans21(0) = 0
             Me.dg_f.Item(0, 24).Value = ans33(0) + ans17(0) + ans22(0)
             Me.dg_f.Item(0, 25).Value = (ans36(0) + ans27(0) + ans30(0))
-            Me.dg_f.Item(0, 26).Value = 0
+            Me.dg_f.Item(0, 26).Value = ans27(0) + ans30(0)
         End If
         For w = base_year + 1 To goal_year1
             '当年ー前年
@@ -707,9 +707,8 @@ Partial Public Class Form21
 
             Me.dg_f.Item(year, 24).Value = Math.Round(ans33(year), 0, MidpointRounding.AwayFromZero)
             Me.dg_f.Item(year, 25).Value = Math.Round(ans36(year), 0, MidpointRounding.AwayFromZero)
-            ' ans_per28 is declared outside the loop, so row 26 is a running total of each year's
-            ' yield plus the ④ transfers in and out. Year 0 shows 0 there, so ④ amounts booked in
-            ' slot 0 appear only in row 25 of year 0.
+            ' ans_per28 is declared outside the loop and starts at year 0's ④ transfers, so row 26
+            ' is a running total of them and each later year's yield plus the ④ transfers in and out.
             ans_per28 = ans_per28 + ans34p1 + ans27(year) + ans30(year)
             Me.dg_f.Item(year, 26).Value = Math.Round(ans_per28, 0, MidpointRounding.AwayFromZero)
 
