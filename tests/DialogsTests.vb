@@ -303,4 +303,24 @@ Public Class DialogsTests
         Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM from_to_tbl WHERE family_no = 1 AND fami_pat_no = 1")))
     End Sub
 
+    <Fact>
+    Public Sub J27_Form21_first_year_transfer_out_of_fund_four_enters_its_running_total()
+        OpenForm1()
+        Dim f21 = OpenForm21()
+        Dim row26 As Func(Of String) = Function() CStr(f21.dg_f.Item(0, 26).Value) & "," & CStr(f21.dg_f.Item(1, 26).Value)
+        '43歳（最初の列）で一時的に 100 を ④→利子・配当・不動産：④累 は最初の列から −100
+        SelectMove(f21, 0, "④", "利子・配当・不動産", "100")
+        f21.tmp_move_btn.PerformClick()
+        Assert.Equal("-100,-100", row26())
+        f21.close_btn.PerformClick()
+        f21 = OpenForm21()
+        Assert.Equal("-100,-100", row26())
+        '43歳から毎年 10 を ④→利子・配当・不動産
+        SelectMove(f21, 0, "④", "利子・配当・不動産", "10")
+        f21.cont_move_btn.PerformClick()
+        Assert.Equal("-110,-120", row26())
+        f21.back_btn.PerformClick()
+        Assert.Equal("-100,-100", row26())
+    End Sub
+
 End Class
