@@ -326,13 +326,13 @@ Partial Public Class Form1
             Me.MoneyDataSet.life_ins_tbl(e.RowIndex).cont_age = family_year_status(dgv.Item(3, e.RowIndex).Value, 0, dgv.Item(6, e.RowIndex).Value)
             Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
         End If
-        Dim year As Double   '基準年からの納付額
+        Dim total As Double   '基準年からの納付額
         Dim all_pat_m As Double '基準年の納付額
         If dgv.Columns(e.ColumnIndex).Name = "life_ins_annual_premium_colum" Or dgv.Columns(e.ColumnIndex).Name = "life_ins_pay_period_colum" Or dgv.Columns(e.ColumnIndex).Name = "life_ins_cont_year_colum" Then
-            ins_premium_sum(Me.MoneyDataSet.life_ins_tbl, year, all_pat_m)
-            life_ins_allyear.Text = Math.Round(year, 0, MidpointRounding.AwayFromZero)
+            ins_premium_sum(Me.MoneyDataSet.life_ins_tbl, total, all_pat_m)
+            life_ins_allyear.Text = Math.Round(total, 0, MidpointRounding.AwayFromZero)
             life_ins_yearall.Text = all_pat_m
-            Me.Fam_pat_tbl_f1TableAdapter.life_ins_all_up(Math.Round(year, 0, MidpointRounding.AwayFromZero), all_pat_m, CInt(plan_sel_family_no.Text), CInt(sel_fami_pat_no.Text))
+            Me.Fam_pat_tbl_f1TableAdapter.life_ins_all_up(Math.Round(total, 0, MidpointRounding.AwayFromZero), all_pat_m, CInt(plan_sel_family_no.Text), CInt(sel_fami_pat_no.Text))
             cals.plan_sel_family_no = plan_sel_family_no
             cals.sel_fami_pat_no = sel_fami_pat_no
             cals.ins_cals(Me)
@@ -341,15 +341,15 @@ Partial Public Class Form1
 
 #End Region
 
-    '保険の一覧の行から、基準年から払込終了までの保険料の合計（year）と基準年の保険料（all_pat_m）を足す
-    Private Sub ins_premium_sum(ByVal ins_dt As DataTable, ByRef year As Double, ByRef all_pat_m As Double)
-        Dim base_year() As String = Split(Fam_pat_tblTableAdapter.GetDataBy1(CInt(plan_sel_family_no.Text), CInt(sel_fami_pat_no.Text))(0).base_date, "/")
+    '保険の一覧の行から、基準年から払込終了までの保険料の合計（total）と基準年の保険料（all_pat_m）を足す
+    Private Sub ins_premium_sum(ByVal ins_dt As DataTable, ByRef total As Double, ByRef all_pat_m As Double)
+        Dim base_date_parts() As String = Split(Fam_pat_tblTableAdapter.GetDataBy1(CInt(plan_sel_family_no.Text), CInt(sel_fami_pat_no.Text))(0).base_date, "/")
         For Each r As DataRow In ins_dt.Rows
             If Not IsDBNull(r("cont_year")) And Not IsDBNull(r("payment_period")) And Not IsDBNull(r("annual_premium")) Then
                 For yy As Double = r("cont_year") To r("cont_year") + r("payment_period") - 1
-                    If yy >= CDbl(base_year(0)) Then
-                        year += Convert.ToDouble(r("annual_premium"))
-                        If yy = CDbl(base_year(0)) Then
+                    If yy >= CDbl(base_date_parts(0)) Then
+                        total += Convert.ToDouble(r("annual_premium"))
+                        If yy = CDbl(base_date_parts(0)) Then
                             all_pat_m += Convert.ToDouble(r("annual_premium"))
                         End If
                     End If
@@ -444,13 +444,13 @@ Partial Public Class Form1
             Me.MoneyDataSet.damage_ins_tbl(e.RowIndex).cont_age = family_year_status(dgv.Item(3, e.RowIndex).Value, 0, dgv.Item(5, e.RowIndex).Value)
             Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
         End If
-        Dim year As Double   '基準年からの納付額
+        Dim total As Double   '基準年からの納付額
         Dim all_pat_m As Double '基準年の納付額
         If dgv.Columns(e.ColumnIndex).Name = "damage_ins_annual_premium_colum" Or dgv.Columns(e.ColumnIndex).Name = "damage_ins_pay_period_colum" Or dgv.Columns(e.ColumnIndex).Name = "damage_ins_cont_year_colum" Then
-            ins_premium_sum(Me.MoneyDataSet.damage_ins_tbl, year, all_pat_m)
-            damage_ins_allyear.Text = Math.Round(year, 0, MidpointRounding.AwayFromZero)
+            ins_premium_sum(Me.MoneyDataSet.damage_ins_tbl, total, all_pat_m)
+            damage_ins_allyear.Text = Math.Round(total, 0, MidpointRounding.AwayFromZero)
             damage_ins_yearall.Text = all_pat_m
-            Me.Fam_pat_tbl_f1TableAdapter.damage_ins_up(Math.Round(year, 0, MidpointRounding.AwayFromZero), all_pat_m, CInt(plan_sel_family_no.Text), CInt(sel_fami_pat_no.Text))
+            Me.Fam_pat_tbl_f1TableAdapter.damage_ins_up(Math.Round(total, 0, MidpointRounding.AwayFromZero), all_pat_m, CInt(plan_sel_family_no.Text), CInt(sel_fami_pat_no.Text))
             cals.plan_sel_family_no = plan_sel_family_no
             cals.sel_fami_pat_no = sel_fami_pat_no
             cals.ins_cals(Me)
@@ -1766,18 +1766,18 @@ Partial Public Class Form1
     '各年の額（val_col を上昇率 up_col、空の時は行の growth_rate で基準年から上げた額）を、基準年からの合計金額
     '（all_box）と基準年の年間合計（year_box）に足して保存し、タブの合計（cals.eme_inc_cals）を出す
     Private Sub eme_inc_sum(ByVal dt As DataTable, ByVal fs_col As String, ByVal val_col As String, ByVal end_col As String, ByVal up_col As String, ByVal all_box As TextBox, ByVal year_box As TextBox)
-        Dim all As Double
-        Dim year As Double
+        Dim total As Double
+        Dim base_year_total As Double
         cf_begin()
         For Each r As DataRow In dt.Rows
             Dim per As Double = If(up_col = "", cf_val(r, "growth_rate"), cf_val(cf_in, up_col))
             For Each kv As KeyValuePair(Of Integer, Double) In cf_span(cf_str(r, fs_col), cf_val(r, "start_age"), cf_val(r, end_col), cf_val(r, val_col), per)
-                all += kv.Value
-                If kv.Key = cf_base Then year += kv.Value
+                total += kv.Value
+                If kv.Key = cf_base Then base_year_total += kv.Value
             Next
         Next
-        pat_total(all_box, all)
-        pat_total(year_box, year)
+        pat_total(all_box, total)
+        pat_total(year_box, base_year_total)
         cals.plan_sel_family_no = plan_sel_family_no
         cals.sel_fami_pat_no = sel_fami_pat_no
         cals.eme_inc_cals(Me)
