@@ -24,11 +24,11 @@ Partial Public Class Form1
 
         '子供１～８が0歳になる年と18歳になる年
         Dim children() As String = {"子供１", "子供２", "子供３", "子供４", "子供５", "子供６", "子供７", "子供８"}
-        Dim chi_s(7) As Integer
-        Dim chi_e(7) As Integer
+        Dim child_birth_year(7) As Integer
+        Dim child_18_year(7) As Integer
         For c As Integer = 0 To 7
-            chi_s(c) = CInt(family_age_status_r(children(c), 0))
-            chi_e(c) = CInt(family_age_status_r(children(c), 18))
+            child_birth_year(c) = CInt(family_age_status_r(children(c), 0))
+            child_18_year(c) = CInt(family_age_status_r(children(c), 18))
         Next
 
         For Each r As DataRow In cf_rows("surpen_fai_tbl").Rows
@@ -60,10 +60,10 @@ Partial Public Class Form1
                 dis_emp = Math.Max(dis_val1, dis_val2)
             End If
 
-            Dim young As Boolean = cf_base < spo_30 And cf_children(chi_s, chi_e, cf_base) = 0
+            Dim young As Boolean = cf_base < spo_30 And cf_children(child_birth_year, child_18_year, cf_base) = 0
             Dim last As Integer = Math.Max(spo_100, self_100)
             For y As Integer = cf_base To last
-                Dim kids As Integer = cf_children(chi_s, chi_e, y)
+                Dim kids As Integer = cf_children(child_birth_year, child_18_year, y)
                 Dim kids_1 As Integer = Math.Min(kids, 2)
                 Dim kids_2 As Integer = Math.Max(kids - 2, 0)
                 Dim surv_base As Double = 0
@@ -102,10 +102,10 @@ Partial Public Class Form1
     End Sub
 
     '年 y に18歳以下（0歳から18歳になる年まで）の子の数
-    Private Function cf_children(ByVal chi_s() As Integer, ByVal chi_e() As Integer, ByVal y As Integer) As Integer
+    Private Function cf_children(ByVal child_birth_year() As Integer, ByVal child_18_year() As Integer, ByVal y As Integer) As Integer
         Dim kids As Integer = 0
-        For c As Integer = 0 To chi_s.Length - 1
-            If chi_s(c) <> 0 And chi_s(c) <= y And y <= chi_e(c) Then
+        For c As Integer = 0 To child_birth_year.Length - 1
+            If child_birth_year(c) <> 0 And child_birth_year(c) <= y And y <= child_18_year(c) Then
                 kids = kids + 1
             End If
         Next

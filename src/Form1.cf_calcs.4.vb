@@ -47,7 +47,7 @@ Partial Public Class Form1
             Dim loan As Double = cf_val(r, "sche_val") - down_payment
             Dim pay_year As Integer = cf_val(r, "pay_year")
             Dim rate As Double = cf_val(r, "interest_rate") / 100
-            Dim gankin As Boolean = cf_str(r, "house_rep_mno") = "元金均等"
+            Dim equal_principal As Boolean = cf_str(r, "house_rep_mno") = "元金均等"
 
             For y As Integer = cf_base To last
                 Dim loan_val As Double = 0
@@ -73,7 +73,7 @@ Partial Public Class Form1
                         aid_val = cf_val(r, "aid_val")
                     End If
                     If y >= p And y < p + pay_year Then
-                        If gankin Then
+                        If equal_principal Then
                             loan_val = loan / pay_year + (loan - loan / pay_year * (y - p)) * rate
                         ElseIf cf_str(r, "house_rep_mno") = "元利均等" Then
                             loan_val = Pmt(rate, pay_year, -loan, 0, DueDate.EndOfPeriod)
@@ -165,13 +165,13 @@ Partial Public Class Form1
             Return vals
         End If
         Dim buy_date As Integer = cf_base + cf_val(r, "buy_sche_time")
-        Dim max_dol As Integer = buy_date
-        Dim tim As Integer = 1
+        Dim last_buy_year As Integer = buy_date
+        Dim interval As Integer = 1
         If cf_val(r, "cons_timing") <> 0 And Not IsDBNull(r("cons_endage")) Then
-            tim = cf_val(r, "cons_timing")
-            max_dol = CInt(family_age_status_r("本人", cf_val(r, "cons_endage")))
+            interval = cf_val(r, "cons_timing")
+            last_buy_year = CInt(family_age_status_r("本人", cf_val(r, "cons_endage")))
         End If
-        For y As Integer = buy_date To max_dol Step tim
+        For y As Integer = buy_date To last_buy_year Step interval
             vals(y) = cf_up(cf_val(r, "buy_budget"), per, y)
         Next
         Return vals
@@ -317,7 +317,7 @@ Partial Public Class Form1
         For Each r As DataRow In cf_rows("arrd_found_tbl", "emergency_pat_no", k).Rows
             If cf_val(r, "death_arr_fund_val") <> 0 Then
                 Dim y As Integer = cf_base
-                If k = 3 Then y = CInt(family_age_status_r("本人", 100))
+                If k = 3 Then y = cf_end
                 If k = 4 Then y = CInt(family_age_status_r("配偶者", 100))
                 cf_db.insert_darrd(dt, y, cf_up(cf_val(r, "death_arr_fund_val"), cf_val(cf_pay, "detha_arrd_up_per"), y), k)
             End If

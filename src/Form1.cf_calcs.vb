@@ -9,8 +9,8 @@ Partial Public Class Form1
     Private cf_end As Integer      '計算の最終年（本人が100歳になる年）
     Private cf_pay As DataRow      'increase_budget_pay_tbl の行（無い時は Nothing）
     Private cf_in As DataRow       'increase_budget_in_tbl の行（無い時は Nothing）
-    Private cf_only As Boolean     '合計だけを出す時（cf_total）は True：年ごとのテーブルを消さず保存もしない
-    Private cf_built As DataTable  'cf_only の時に作った年ごとの行
+    Private totals_only As Boolean   '合計だけを出す時（cf_total）は True：年ごとのテーブルを消さず保存もしない
+    Private cf_built As DataTable  'totals_only の時に作った年ごとの行
 
     '反映ボタン押下時：計算する項目を選ぶ画面を開く
     Private Sub reflect_btn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles reflect_btn.Click
@@ -171,7 +171,7 @@ Partial Public Class Form1
 
     '年ごとのテーブル tbl からこのパターンの行（eme_col を渡した時はそのパターン番号 eme_no の行だけ）を消す
     Private Sub cf_del(ByVal tbl As String, Optional ByVal eme_col As String = "", Optional ByVal eme_no As Integer = 0)
-        If cf_only Then Exit Sub
+        If totals_only Then Exit Sub
         Using conn As New SqlCeConnection(My.MySettings.Default.moneyConnectionString)
             conn.Open()
             Dim cmd As SqlCeCommand = conn.CreateCommand()
@@ -188,7 +188,7 @@ Partial Public Class Form1
 
     '作った行を作った順にアダプター adapter で保存する
     Private Sub cf_save(ByVal adapter As Object, ByVal dt As DataTable)
-        If cf_only Then
+        If totals_only Then
             cf_built = dt
             Exit Sub
         End If
@@ -203,11 +203,11 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub cf_total(ByVal build As Action, ByVal val_col As String, ByVal all_box As TextBox, Optional ByVal yearall_box As TextBox = Nothing, Optional ByVal year_col As String = "year")
         cf_begin()
-        cf_only = True
+        totals_only = True
         Try
             build()
         Finally
-            cf_only = False
+            totals_only = False
         End Try
         pat_total(all_box, cf_sum(cf_built, val_col))
         If yearall_box IsNot Nothing Then
