@@ -10,8 +10,6 @@ Imports System.Text.RegularExpressions
 ''' </summary>
 Public Class Common
 
-    Private Const dbFile As String = "\money.sdf"
-
     ''' <summary>
     ''' 家族番号とパターン番号を持つ計画テーブル。パターンの複製・削除とエクスポートの対象。
     ''' </summary>
@@ -100,11 +98,11 @@ Public Class Common
     End Sub
 
     'プログレスバーと％表示
-    Public Sub progress(ByVal bar As ProgressBar, ByVal parcent As Label, ByVal max As Integer, ByVal pos As Integer)
+    Public Sub progress(ByVal bar As ProgressBar, ByVal percentLabel As Label, ByVal max As Integer, ByVal pos As Integer)
         bar.Value = pos
-        parcent.Text = CInt(pos / max * 100) & "%"
+        percentLabel.Text = CInt(pos / max * 100) & "%"
         bar.Refresh()
-        parcent.Refresh()
+        percentLabel.Refresh()
     End Sub
 #End Region
 
@@ -164,7 +162,7 @@ Public Class Common
 
     'パターン pat_no + 1 の行を消し、パターン pat_no の行をすべての計画テーブルでパターン pat_no + 1 として複製する
     Public Sub patCopy(ByVal family_no As Integer, ByVal pat_no As Integer)
-        Using conn As New SqlCeConnection("Data Source=|DataDirectory|" & dbFile)
+        Using conn As New SqlCeConnection(My.MySettings.Default.moneyConnectionString)
             conn.Open()
             Dim tran As SqlCeTransaction = conn.BeginTransaction()
             DeleteRows(conn, tran, family_no, pat_no + 1)
@@ -188,7 +186,7 @@ Public Class Common
     ''' </summary>
     Public Function dataOut(ByVal dialog As SaveFileDialog, ByVal conditions As String()) As String
         Dim data As New DataSet("money")
-        Using conn As New SqlCeConnection("Data Source=|DataDirectory|" & dbFile)
+        Using conn As New SqlCeConnection(My.MySettings.Default.moneyConnectionString)
             conn.Open()
             For Each tbl As String In {"family_tbl"}.Concat(planTables)
                 Dim cmd As SqlCeCommand = conn.CreateCommand()
@@ -210,7 +208,7 @@ Public Class Common
     Public Sub dataReads(ByVal path As String, ByVal single_flag As Boolean, ByVal family_no As String)
         Dim data As New DataSet
         data.ReadXml(path, XmlReadMode.ReadSchema)
-        Using conn As New SqlCeConnection("Data Source=|DataDirectory|" & dbFile)
+        Using conn As New SqlCeConnection(My.MySettings.Default.moneyConnectionString)
             conn.Open()
             Dim tran As SqlCeTransaction = conn.BeginTransaction()
             Dim cmd As SqlCeCommand = conn.CreateCommand()
@@ -314,7 +312,7 @@ Public Class Common
         Dim cb As DataGridViewComboBoxColumn = dgv.Columns.OfType(Of DataGridViewComboBoxColumn)().
             FirstOrDefault(Function(c) c.DataPropertyName = col)
         If cb Is Nothing Then Exit Sub
-        Using conn As New SqlCeConnection("Data Source=|DataDirectory|" & dbFile)
+        Using conn As New SqlCeConnection(My.MySettings.Default.moneyConnectionString)
             conn.Open()
             Dim cmd As SqlCeCommand = conn.CreateCommand()
             cmd.CommandText = sql
