@@ -322,8 +322,8 @@ Partial Public Class Form1
         Me.Life_ins_tblTableAdapter.Fill(Me.MoneyDataSet.life_ins_tbl, CInt(plan_sel_family_no.Text), CInt(sel_fami_pat_no.Text))
         Dim dgv As DataGridView = DirectCast(sender, DataGridView)
         '契約年齢は被保険者の契約年の年齢
-        If (dgv.Columns(e.ColumnIndex).Name = "life_ins_cont_year_colum" Or dgv.Columns(e.ColumnIndex).Name = "life_ins_insure_colum") AndAlso Not dgv.Rows(e.RowIndex).IsNewRow AndAlso Not IsDBNull(dgv.Item(3, e.RowIndex).Value) And Not IsDBNull(dgv.Item(6, e.RowIndex).Value) Then
-            Me.MoneyDataSet.life_ins_tbl(e.RowIndex).cont_age = family_year_status(dgv.Item(3, e.RowIndex).Value, 0, dgv.Item(6, e.RowIndex).Value)
+        If (dgv.Columns(e.ColumnIndex).Name = "life_ins_cont_year_colum" Or dgv.Columns(e.ColumnIndex).Name = "life_ins_insure_colum") AndAlso Not dgv.Rows(e.RowIndex).IsNewRow AndAlso Not IsDBNull(dgv.Rows(e.RowIndex).Cells("life_ins_insure_colum").Value) And Not IsDBNull(dgv.Rows(e.RowIndex).Cells("life_ins_cont_year_colum").Value) Then
+            Me.MoneyDataSet.life_ins_tbl(e.RowIndex).cont_age = family_year_status(dgv.Rows(e.RowIndex).Cells("life_ins_insure_colum").Value, 0, dgv.Rows(e.RowIndex).Cells("life_ins_cont_year_colum").Value)
             Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
         End If
         Dim total As Double   '基準年からの納付額
@@ -440,8 +440,8 @@ Partial Public Class Form1
         Me.Damage_ins_tblTableAdapter.Fill(Me.MoneyDataSet.damage_ins_tbl, CInt(plan_sel_family_no.Text), CInt(sel_fami_pat_no.Text))
         Dim dgv As DataGridView = DirectCast(sender, DataGridView)
         '契約年齢は被保険者の契約年の年齢
-        If (dgv.Columns(e.ColumnIndex).Name = "damage_ins_cont_year_colum" Or dgv.Columns(e.ColumnIndex).Name = "damage_ins_insure_colum") AndAlso Not dgv.Rows(e.RowIndex).IsNewRow AndAlso Not IsDBNull(dgv.Item(3, e.RowIndex).Value) And Not IsDBNull(dgv.Item(5, e.RowIndex).Value) Then
-            Me.MoneyDataSet.damage_ins_tbl(e.RowIndex).cont_age = family_year_status(dgv.Item(3, e.RowIndex).Value, 0, dgv.Item(5, e.RowIndex).Value)
+        If (dgv.Columns(e.ColumnIndex).Name = "damage_ins_cont_year_colum" Or dgv.Columns(e.ColumnIndex).Name = "damage_ins_insure_colum") AndAlso Not dgv.Rows(e.RowIndex).IsNewRow AndAlso Not IsDBNull(dgv.Rows(e.RowIndex).Cells("damage_ins_insure_colum").Value) And Not IsDBNull(dgv.Rows(e.RowIndex).Cells("damage_ins_cont_year_colum").Value) Then
+            Me.MoneyDataSet.damage_ins_tbl(e.RowIndex).cont_age = family_year_status(dgv.Rows(e.RowIndex).Cells("damage_ins_insure_colum").Value, 0, dgv.Rows(e.RowIndex).Cells("damage_ins_cont_year_colum").Value)
             Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
         End If
         Dim total As Double   '基準年からの納付額
