@@ -6,7 +6,7 @@ Partial Public Class Form1
         Try
             'エクセルブック呼び出し
             Dim app As New Excel.Application
-            Dim books As Excel.Workbook = app.Workbooks.Open(apPath & "\report\saving_graph_d2.xls")
+            Dim book As Excel.Workbook = app.Workbooks.Open(apPath & "\report\saving_graph_d2.xls")
 
             'エクセルコピー元ブック呼び出し
             Dim savingGraphPath As String = apPath & "\report\saving_graph_d2.xls"
@@ -14,12 +14,10 @@ Partial Public Class Form1
             Dim savingGraphTempPath As String = apPath & "\output\saving_graph_d2.xls"
             '一時格納用シートにコピー
             System.IO.File.Copy(savingGraphPath, savingGraphTempPath, True)
-            Dim books1 As Excel.Sheets = app.Sheets
-            Dim sheet As Excel.Worksheet = books1.Item(1)
-            Dim valueSheet As Object = books1.Item(1)
-            Dim graphSheet As Object = books1.Item(1)
-            valueSheet = books1("累計収支グラフ")
-            graphSheet = books1("単年度収支グラフ")
+            Dim sheets As Excel.Sheets = app.Sheets
+            Dim sheet As Excel.Worksheet = sheets.Item(1)
+            Dim valueSheet As Object = sheets("累計収支グラフ")
+            Dim graphSheet As Object = sheets("単年度収支グラフ")
 
             prog.Show()
 
@@ -45,10 +43,10 @@ Partial Public Class Form1
             'エクセルpopup許可
             app.DisplayAlerts = True
 
-            Dim msg As String = books.Name.ToString
+            Dim msg As String = book.Name.ToString
             Do Until msg = ""
                 Try
-                    msg = books.Name.ToString
+                    msg = book.Name.ToString
                 Catch comEx As System.Runtime.InteropServices.COMException
                     msg = ""
                 End Try
