@@ -21,8 +21,8 @@ Partial Public Class Form6
         Dim fam_stru_tbl As moneyDataSet.fam_stru_tblDataTable = Fam_stru_tblTableAdapter.GetDataBy1(family_no_text.Text, fami_pat_no_text.Text, child_edu_tbl.Item(0).child_edu_fs_no)
 
         Dim base_kind1_val As Integer = box_val(kind1_val_text)
-        Dim base_year As Integer = 6 - fam_stru_tbl.Item(0).age - 6
-        Dim kind1_upval As Integer = (1 + edu_up_per / 100) ^ base_year * base_kind1_val
+        Dim up_years As Integer = 6 - fam_stru_tbl.Item(0).age - 6
+        Dim kind1_upval As Integer = (1 + edu_up_per / 100) ^ up_years * base_kind1_val
         Child_edu_tblTableAdapter.kind1_upval_up(kind1_upval, family_no_text.Text, fami_pat_no_text.Text, child_edu_tbl.Item(0).child_edu_no)
 
         kind_all_val.Text = box_val(kind1_val_text) + box_val(kind2_val_text) + box_val(kind3_val_text) + box_val(kind4_val_text) + box_val(kind5_val_text) + box_val(kind6_val_text)
@@ -42,8 +42,8 @@ Partial Public Class Form6
         Dim fam_stru_tbl As moneyDataSet.fam_stru_tblDataTable = Fam_stru_tblTableAdapter.GetDataBy1(family_no_text.Text, fami_pat_no_text.Text, child_edu_tbl.Item(0).child_edu_fs_no)
 
         Dim base_kind2_val As Integer = box_val(kind2_val_text)
-        Dim base_year As Integer = 6 - fam_stru_tbl.Item(0).age - 5
-        Dim kind2_upval As Integer = (1 + edu_up_per / 100) ^ base_year * base_kind2_val
+        Dim up_years As Integer = 6 - fam_stru_tbl.Item(0).age - 5
+        Dim kind2_upval As Integer = (1 + edu_up_per / 100) ^ up_years * base_kind2_val
         Child_edu_tblTableAdapter.kind2_upval_up(kind2_upval, family_no_text.Text, fami_pat_no_text.Text, child_edu_tbl.Item(0).child_edu_no)
 
         kind_all_val.Text = box_val(kind1_val_text) + box_val(kind2_val_text) + box_val(kind3_val_text) + box_val(kind4_val_text) + box_val(kind5_val_text) + box_val(kind6_val_text)
@@ -62,16 +62,16 @@ Partial Public Class Form6
         Dim edu_up_per As Decimal = increase_budget_pay_tbl.Item(0).education_up_per
         Dim fam_stru_tbl As moneyDataSet.fam_stru_tblDataTable = Fam_stru_tblTableAdapter.GetDataBy1(CInt(family_no_text.Text), CInt(fami_pat_no_text.Text), child_edu_tbl.Item(0).child_edu_fs_no)
         '入学年に何人いるか計算用
-        Dim byou_year_child_count As Double = 0
-        If child_edu_tbl.Item(0).preuni1_val <> 0 Then byou_year_child_count += 1
-        If child_edu_tbl.Item(0).preuni2_val <> 0 Then byou_year_child_count += 1
-        If child_edu_tbl.Item(0).preuni3_val <> 0 Then byou_year_child_count += 1
-        If child_edu_tbl.Item(0).preuni4_val <> 0 Then byou_year_child_count += 1
-        If child_edu_tbl.Item(0).preuni5_val <> 0 Then byou_year_child_count += 1
-        If child_edu_tbl.Item(0).preuni6_val <> 0 Then byou_year_child_count += 1
+        Dim preuni_years As Double = 0
+        If child_edu_tbl.Item(0).preuni1_val <> 0 Then preuni_years += 1
+        If child_edu_tbl.Item(0).preuni2_val <> 0 Then preuni_years += 1
+        If child_edu_tbl.Item(0).preuni3_val <> 0 Then preuni_years += 1
+        If child_edu_tbl.Item(0).preuni4_val <> 0 Then preuni_years += 1
+        If child_edu_tbl.Item(0).preuni5_val <> 0 Then preuni_years += 1
+        If child_edu_tbl.Item(0).preuni6_val <> 0 Then preuni_years += 1
 
         Dim uni5_val As Integer = box_val(uni5_val_text)
-        Dim uni5_year As Integer = CInt((23 + byou_year_child_count) - fam_stru_tbl.Item(0).age - 2)
+        Dim uni5_year As Integer = CInt((23 + preuni_years) - fam_stru_tbl.Item(0).age - 2)
         Dim uni5_upval As Integer = Math.Pow(1 + (edu_up_per / 100), uni5_year) * uni5_val
         Child_edu_tblTableAdapter.uni5_upval_up(uni5_upval, CInt(family_no_text.Text), CInt(fami_pat_no_text.Text), child_edu_tbl.Item(0).child_edu_no)
 
@@ -91,16 +91,16 @@ Partial Public Class Form6
         Dim edu_up_per As Decimal = increase_budget_pay_tbl.Item(0).education_up_per
         Dim fam_stru_tbl As moneyDataSet.fam_stru_tblDataTable = Fam_stru_tblTableAdapter.GetDataBy1(CInt(family_no_text.Text), CInt(fami_pat_no_text.Text), child_edu_tbl.Item(0).child_edu_fs_no)
         '入学年に何人いるか計算用
-        Dim byou_year_child_count As Double = 0
-        If child_edu_tbl.Item(0).preuni1_val <> 0 Then byou_year_child_count += 1
-        If child_edu_tbl.Item(0).preuni2_val <> 0 Then byou_year_child_count += 1
-        If child_edu_tbl.Item(0).preuni3_val <> 0 Then byou_year_child_count += 1
-        If child_edu_tbl.Item(0).preuni4_val <> 0 Then byou_year_child_count += 1
-        If child_edu_tbl.Item(0).preuni5_val <> 0 Then byou_year_child_count += 1
-        If child_edu_tbl.Item(0).preuni6_val <> 0 Then byou_year_child_count += 1
+        Dim preuni_years As Double = 0
+        If child_edu_tbl.Item(0).preuni1_val <> 0 Then preuni_years += 1
+        If child_edu_tbl.Item(0).preuni2_val <> 0 Then preuni_years += 1
+        If child_edu_tbl.Item(0).preuni3_val <> 0 Then preuni_years += 1
+        If child_edu_tbl.Item(0).preuni4_val <> 0 Then preuni_years += 1
+        If child_edu_tbl.Item(0).preuni5_val <> 0 Then preuni_years += 1
+        If child_edu_tbl.Item(0).preuni6_val <> 0 Then preuni_years += 1
 
         Dim uni6_val As Integer = box_val(uni6_val_text)
-        Dim uni6_year As Integer = CInt((23 + byou_year_child_count) - fam_stru_tbl.Item(0).age - 1)
+        Dim uni6_year As Integer = CInt((23 + preuni_years) - fam_stru_tbl.Item(0).age - 1)
         Dim uni6_upval As Integer = Math.Pow(1 + (edu_up_per / 100), uni6_year) * uni6_val
         Child_edu_tblTableAdapter.uni6_upval_up(uni6_upval, CInt(family_no_text.Text), CInt(fami_pat_no_text.Text), child_edu_tbl.Item(0).child_edu_no)
 
