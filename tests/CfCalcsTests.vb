@@ -2,7 +2,7 @@ Imports System.Data.SqlServerCe
 Imports MONEY_BALANCE_PLANNING.moneyDataSetTableAdapters
 
 ''' <summary>
-''' 反映（J28）：Form1 の反映ボタンで Form23 を開き、計算・リセットで年ごとのテーブルを作り直す。
+''' 反映：Form1 の反映ボタンで Form23 を開き、計算・リセットで年ごとのテーブルを作り直す。
 ''' </summary>
 Public Class CfCalcsTests
 

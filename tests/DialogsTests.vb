@@ -3,7 +3,7 @@ Imports System.Reflection
 Imports App = MONEY_BALANCE_PLANNING.My
 
 ''' <summary>
-''' J20 Form6・J26 Form8（年ごとの教育費）、J27 Form21（資金移動）、J29 Form7（上昇率マスタ）。
+''' Form6・Form8（年ごとの教育費）、Form21（資金移動）、Form7（上昇率マスタ）。
 ''' 各画面は Form1 や Form23 のボタンと同じく、既定のインスタンスに家族・パターン番号を入れて開く。
 ''' </summary>
 Public Class DialogsTests
@@ -58,7 +58,7 @@ Public Class DialogsTests
     End Function
 
     <Fact>
-    Public Sub J20_Form6_year_cost_is_stored_and_Form1_total_follows()
+    Public Sub Form6_year_cost_is_stored_and_Form1_total_follows()
         Exec("INSERT INTO child_edu_tbl (family_no, fami_pat_no, child_edu_no, child_edu_fs_no, kind_school_val, ele_school_val, mid_school_val, high_school_val, preuni_school_val, univ_school_val, all_val, upall_val, " &
              "kind1_val, kind2_val, kind3_val, kind4_val, kind5_val, kind6_val, ele1_val, ele2_val, ele3_val, ele4_val, ele5_val, ele6_val, mid1_val, mid2_val, mid3_val, high1_val, high2_val, high3_val, " &
              "preuni1_val, preuni2_val, preuni3_val, preuni4_val, preuni5_val, preuni6_val, uni1_val, uni2_val, uni3_val, uni4_val, uni5_val, uni6_val, " &
@@ -89,7 +89,7 @@ Public Class DialogsTests
     End Sub
 
     <Fact>
-    Public Sub J20_Form6_close_button_closes_it()
+    Public Sub Form6_close_button_closes_it()
         Dim f1 = OpenForm1()
         App.MyProject.Forms.Form6.family_no_text.Text = f1.plan_sel_family_no.Text
         App.MyProject.Forms.Form6.fami_pat_no_text.Text = f1.sel_fami_pat_no.Text
@@ -102,7 +102,7 @@ Public Class DialogsTests
     End Sub
 
     <Fact>
-    Public Sub J20_Form6_university_year_waits_one_year_per_preuni_year()
+    Public Sub Form6_university_year_waits_one_year_per_preuni_year()
         Exec("INSERT INTO child_edu_tbl (family_no, fami_pat_no, child_edu_no, child_edu_fs_no, kind_school_val, ele_school_val, mid_school_val, high_school_val, preuni_school_val, univ_school_val, all_val, upall_val, " &
              "kind1_val, kind2_val, kind3_val, kind4_val, kind5_val, kind6_val, ele1_val, ele2_val, ele3_val, ele4_val, ele5_val, ele6_val, mid1_val, mid2_val, mid3_val, high1_val, high2_val, high3_val, " &
              "preuni1_val, preuni2_val, preuni3_val, preuni4_val, preuni5_val, preuni6_val, uni1_val, uni2_val, uni3_val, uni4_val, uni5_val, uni6_val, " &
@@ -131,7 +131,7 @@ Public Class DialogsTests
     End Sub
 
     <Fact>
-    Public Sub J26_Form8_scenario_year_cost_is_stored_and_Form1_total_follows()
+    Public Sub Form8_scenario_year_cost_is_stored_and_Form1_total_follows()
         Exec("INSERT INTO eme_chi_edu_tbl (family_no, fami_pat_no, emergency_pat_no, child_edu_no, child_edu_fs_no, kind_school_val, ele_school_val, mid_school_val, high_school_val, preuni_school_val, univ_school_val, all_val, upall_val, " &
              "kind1_val, kind2_val, kind3_val, kind4_val, kind5_val, kind6_val, ele1_val, ele2_val, ele3_val, ele4_val, ele5_val, ele6_val, mid1_val, mid2_val, mid3_val, high1_val, high2_val, high3_val, " &
              "preuni1_val, preuni2_val, preuni3_val, preuni4_val, preuni5_val, preuni6_val, uni1_val, uni2_val, uni3_val, uni4_val, uni5_val, uni6_val, " &
@@ -161,7 +161,7 @@ Public Class DialogsTests
     End Sub
 
     <Fact>
-    Public Sub J26_Form8_income_loss_scenario_total_follows()
+    Public Sub Form8_income_loss_scenario_total_follows()
         Exec("INSERT INTO eme_chi_edu_tbl (family_no, fami_pat_no, emergency_pat_no, child_edu_no, child_edu_fs_no) VALUES (1, 1, 3, 2, '山田 一郎')")
         Dim f1 = OpenForm1()
 
@@ -182,7 +182,7 @@ Public Class DialogsTests
     End Sub
 
     <Fact>
-    Public Sub J26_Form8_university_years_shift_by_the_preparation_years()
+    Public Sub Form8_university_years_shift_by_the_preparation_years()
         '大学準備 1・2年目に記入あり（2年）
         Exec("INSERT INTO eme_chi_edu_tbl (family_no, fami_pat_no, emergency_pat_no, child_edu_no, child_edu_fs_no, preuni1_val, preuni2_val) VALUES (1, 1, 1, 2, '山田 一郎', 500000, 500000)")
         Dim f1 = OpenForm1()
@@ -204,7 +204,7 @@ Public Class DialogsTests
     End Sub
 
     <Fact>
-    Public Sub J29_Form7_growth_rate_is_stored()
+    Public Sub Form7_growth_rate_is_stored()
         OpenForm1()
         'Form1 の master_btn（Form23 の mst_btn も同じ）と同じく開く
         App.MyProject.Forms.Form7.family_no_text.Text = 1
@@ -245,7 +245,7 @@ Public Class DialogsTests
     End Sub
 
     <Fact>
-    Public Sub J27_Form21_moves_are_stored_shown_and_undone()
+    Public Sub Form21_moves_are_stored_shown_and_undone()
         OpenForm1()
         Dim f21 = OpenForm21()
         Dim g = f21.dg_f
@@ -285,7 +285,7 @@ Public Class DialogsTests
     End Sub
 
     <Fact>
-    Public Sub J27_Form21_without_family_rows_starts_at_age_1_and_moves_are_undone()
+    Public Sub Form21_without_family_rows_starts_at_age_1_and_moves_are_undone()
         Exec("DELETE FROM fam_stru_tbl WHERE family_no = 1 AND fami_pat_no = 1")
         OpenForm1()
         Dim f21 = OpenForm21()
@@ -304,7 +304,7 @@ Public Class DialogsTests
     End Sub
 
     <Fact>
-    Public Sub J27_Form21_first_year_transfer_out_of_fund_four_enters_its_running_total()
+    Public Sub Form21_first_year_transfer_out_of_fund_four_enters_its_running_total()
         OpenForm1()
         Dim f21 = OpenForm21()
         Dim row26 As Func(Of String) = Function() CStr(f21.dg_f.Item(0, 26).Value) & "," & CStr(f21.dg_f.Item(1, 26).Value)

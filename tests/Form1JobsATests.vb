@@ -3,7 +3,7 @@ Imports System.Reflection
 Imports App = MONEY_BALANCE_PLANNING.My
 
 ''' <summary>
-''' Form1 の入力（J11〜J17、J22、J36、J37）。Form2 の「編集」と同じく、既定のインスタンスに家族1・パターン1 を入れて開き、
+''' Form1 の入力。Form2 の「編集」と同じく、既定のインスタンスに家族1・パターン1 を入れて開き、
 ''' 利用者と同じくタブを選び、表に入力し、チェックを押して、money.sdf の新しいコピーを読む。
 ''' </summary>
 Public Class Form1JobsATests
@@ -80,7 +80,7 @@ Public Class Form1JobsATests
     End Sub
 
     <Fact>
-    Public Sub J11_selecting_a_tab_loads_its_rows()
+    Public Sub Selecting_a_tab_loads_its_rows()
         Exec("INSERT INTO fin_asset_tbl (family_no, fami_pat_no, product_name, balance) VALUES (1, 1, '定期預金', 300)")
         Exec("INSERT INTO house_tbl (family_no, fami_pat_no, house_val) VALUES (1, 1, 120)")
         Exec("INSERT INTO fin_asset_tbl (family_no, fami_pat_no, product_name, balance) VALUES (1, 2, '別のパターン', 1)")
@@ -97,7 +97,7 @@ Public Class Form1JobsATests
     End Sub
 
     <Fact>
-    Public Sub J12_family_grid_rejects_a_same_name_and_updates_the_child_school_status()
+    Public Sub Family_grid_rejects_a_same_name_and_updates_the_child_school_status()
         Exec("INSERT INTO fam_stru_tbl (family_no, fami_pat_no, fam_stru_no, fam_name, relation_mno, fam_birthday, sex_mno, age) VALUES (1, 1, 2, '山田 一郎', '子供１', '2015/06/10', '男', 8)")
         Exec("INSERT INTO child_edu_tbl (family_no, fami_pat_no, child_edu_no, child_edu_fs_no) VALUES (1, 1, 1, '山田 一郎')")
         Dim f = OpenForm1()
@@ -126,7 +126,7 @@ Public Class Form1JobsATests
     End Sub
 
     <Fact>
-    Public Sub J12_two_family_members_entered_one_after_another_are_saved()
+    Public Sub Two_family_members_entered_one_after_another_are_saved()
         Dim f = OpenForm1()
         Dim g = f.profile_family_datalist
         g.Focus()
@@ -154,7 +154,7 @@ Public Class Form1JobsATests
     End Sub
 
     <Fact>
-    Public Sub J12_family_name_cancelled_with_escape_leaves_no_row()
+    Public Sub Family_name_cancelled_with_escape_leaves_no_row()
         Dim f = OpenForm1()
         Dim g = f.profile_family_datalist
         '追加用の行に名前を打って Esc で取り消し、追加用の行を押し、その上の行を押しても落ちず、空の行も残らない
@@ -175,7 +175,7 @@ Public Class Form1JobsATests
     End Sub
 
     <Fact>
-    Public Sub J13_plan_check_boxes_write_the_pattern_and_the_scenario()
+    Public Sub Plan_check_boxes_write_the_pattern_and_the_scenario()
         Dim f = OpenForm1()
 
         ClickCheck(f.all_income_chk)
@@ -189,7 +189,7 @@ Public Class Form1JobsATests
     End Sub
 
     <Fact>
-    Public Sub J14_asset_real_estate_loan_and_insurance_grids_save()
+    Public Sub Asset_real_estate_loan_and_insurance_grids_save()
         Dim f = OpenForm1()
         SelectTab(f, f.financial_assets_tab)
         'ローン種類はマスタから選べる
@@ -203,7 +203,7 @@ Public Class Form1JobsATests
     End Sub
 
     <Fact>
-    Public Sub J15_income_grids_save()
+    Public Sub Income_grids_save()
         Dim f = OpenForm1()
         SelectTab(f, f.income_tab)
 
@@ -217,7 +217,7 @@ Public Class Form1JobsATests
     End Sub
 
     <Fact>
-    Public Sub J16_living_expense_boxes_save()
+    Public Sub Living_expense_boxes_save()
         Dim f = OpenForm1()
         SelectTab(f, f.pay_tab)
 
@@ -233,7 +233,7 @@ Public Class Form1JobsATests
     End Sub
 
     <Fact>
-    Public Sub J17_future_life_event_grids_save()
+    Public Sub Future_life_event_grids_save()
         Dim f = OpenForm1()
         SelectTab(f, f.future_lifeeve_tab)
 
@@ -244,7 +244,7 @@ Public Class Form1JobsATests
     End Sub
 
     <Fact>
-    Public Sub J17_enter_in_the_last_child_support_row_saves_no_blank_row()
+    Public Sub Enter_in_the_last_child_support_row_saves_no_blank_row()
         Dim f = OpenForm1()
         SelectTab(f, f.child_lifeeve_tab)
         Dim g = f.child_mar_datalist
@@ -260,7 +260,7 @@ Public Class Form1JobsATests
     End Sub
 
     <Fact>
-    Public Sub J22_future_balance_shows_the_future_totals()
+    Public Sub Future_balance_shows_the_future_totals()
         Exec("UPDATE future_inc_tbl SET future_inc_val = 1000000 WHERE family_no = 1 AND fami_pat_no = 1 AND future_inc_no = 6")
         Exec("UPDATE future_pay_tbl SET future_pay_val = 200000 WHERE family_no = 1 AND fami_pat_no = 1 AND future_pay_no = 3")
         Exec("UPDATE fam_pat_tbl SET li_ins_all = 30000, da_ins_all = 20000 WHERE family_no = 1 AND fami_pat_no = 1")
@@ -293,7 +293,7 @@ Public Class Form1JobsATests
     End Sub
 
     <Fact>
-    Public Sub J36_back_to_the_pattern_list_and_quit()
+    Public Sub Back_to_the_pattern_list_and_quit()
         Dim f2 = App.MyProject.Forms.Form2
         f2.Show()
         Application.DoEvents()
@@ -330,7 +330,7 @@ Public Class Form1JobsATests
     End Sub
 
     <Fact>
-    Public Sub J37_entering_a_group_shows_its_help()
+    Public Sub Entering_a_group_shows_its_help()
         Dim f = OpenForm1()
         SelectTab(f, f.financial_assets_tab)
 

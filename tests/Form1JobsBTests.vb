@@ -3,8 +3,8 @@ Imports System.Reflection
 Imports App = MONEY_BALANCE_PLANNING.My
 
 ''' <summary>
-''' Form1 のお子様の教育（J18・J19・J26）、援助・年金・企業手当て（J21）、もしもの時（J23）、四つのシナリオの今後と
-''' お子様（J24・J25）。Form2 の「編集」と同じく家族1・パターン1で Form1 を開き、利用者のように入力して表を読む。
+''' Form1 のお子様の教育、援助・年金・企業手当て、もしもの時、四つのシナリオの今後と
+''' お子様。Form2 の「編集」と同じく家族1・パターン1で Form1 を開き、利用者のように入力して表を読む。
 ''' </summary>
 Public Class Form1JobsBTests
     Implements IDisposable
@@ -53,7 +53,7 @@ Public Class Form1JobsBTests
         Application.DoEvents()
     End Sub
 
-    '家族構成に子供を入れておく（家族構成の保存は J12）
+    '家族構成に子供を入れておく
     Private Shared Sub AddChild(ByVal no As Integer, ByVal name As String, ByVal relation As String, ByVal birthday As String, ByVal age As Integer)
         Exec("INSERT INTO fam_stru_tbl (family_no, fami_pat_no, fam_stru_no, fam_name, relation_mno, fam_birthday, sex_mno, age) VALUES (1, 1, " & no & ", '" & name & "', '" & relation & "', '" & birthday & "', '男', " & age & ")")
     End Sub
@@ -89,7 +89,7 @@ Public Class Form1JobsBTests
     End Sub
 
     <Fact>
-    Public Sub J18_school_choices_of_each_child_are_stored()
+    Public Sub School_choices_of_each_child_are_stored()
         AddChild(2, "山田 一郎", "子供１", "2015/06/10", 8)
         AddChild(3, "山田 花子", "子供２", "2019/05/01", 4)
         Dim f = OpenForm1()
@@ -116,7 +116,7 @@ Public Class Form1JobsBTests
     End Sub
 
     <Fact>
-    Public Sub J19_child_education_cost_is_split_over_the_years_with_totals()
+    Public Sub Child_education_cost_is_split_over_the_years_with_totals()
         AddChild(2, "山田 一郎", "子供１", "2015/06/10", 8)
         Exec("UPDATE increase_budget_pay_tbl SET education_up_per = 2 WHERE family_no = 1 AND fami_pat_no = 1")
         Dim f = OpenForm1()
@@ -140,7 +140,7 @@ Public Class Form1JobsBTests
     End Sub
 
     <Fact>
-    Public Sub J19_a_kindergarten_child_gets_every_school_year_grown_until_entry()
+    Public Sub A_kindergarten_child_gets_every_school_year_grown_until_entry()
         '幼稚園2年と記録された子（基準日 2024/04/01 に4歳）。小学校まで3年、高校まで12年、大学まで15年
         AddChild(2, "山田 花子", "子供２", "2019/05/01", 4)
         Exec("INSERT INTO child_edu_tbl (family_no, fami_pat_no, child_edu_no, child_edu_fs_no, sch_status_mno, sch_status_grade) VALUES (1, 1, 2, '山田 花子', '幼稚園', 2)")
@@ -164,7 +164,7 @@ Public Class Form1JobsBTests
     End Sub
 
     <Fact>
-    Public Sub J21_child_support_pensions_and_company_benefits_are_stored()
+    Public Sub Child_support_pensions_and_company_benefits_are_stored()
         AddChild(2, "山田 一郎", "子供１", "2015/06/10", 8)
         Dim f = OpenForm1()
         'お子様への援助
@@ -188,7 +188,7 @@ Public Class Form1JobsBTests
     End Sub
 
     <Fact>
-    Public Sub J23_emergency_insurance_loans_and_incomes_are_stored()
+    Public Sub Emergency_insurance_loans_and_incomes_are_stored()
         Dim f = OpenForm1()
         SelectTab(f, f.emergency_tab)
         Dim grids = New Object() {
@@ -209,7 +209,7 @@ Public Class Form1JobsBTests
     End Sub
 
     <Fact>
-    Public Sub J23_emergency_loan_and_income_totals_are_stored_and_added_up()
+    Public Sub Emergency_loan_and_income_totals_are_stored_and_added_up()
         Exec("UPDATE increase_budget_in_tbl SET re_interd_up_per = 2 WHERE family_no = 1 AND fami_pat_no = 1")
         Dim f = OpenForm1()
         SelectTab(f, f.emergency_tab)
@@ -242,7 +242,7 @@ Public Class Form1JobsBTests
     End Sub
 
     <Fact>
-    Public Sub J24_scenario_house_goods_leisure_and_second_life_are_stored_for_all_four()
+    Public Sub Scenario_house_goods_leisure_and_second_life_are_stored_for_all_four()
         Dim f = OpenForm1()
         Dim scenarios = New Object() {
             New Object() {1, f.maineme_future_lifeeve_tab, f.maineme_house_datalist, f.maineme_durable_goods_datalist, f.maineme_leisure_datalist, f.maineme_second_life_datalist},
@@ -276,7 +276,7 @@ Public Class Form1JobsBTests
     End Sub
 
     <Fact>
-    Public Sub J24_scenario_second_life_total_survives_a_change_entry()
+    Public Sub Scenario_second_life_total_survives_a_change_entry()
         '本人万が一のセカンドライフは配偶者の年齢で数える
         Exec("INSERT INTO fam_stru_tbl (family_no, fami_pat_no, fam_stru_no, fam_name, relation_mno, fam_birthday, sex_mno, age) VALUES (1, 1, 2, '山田 花子', '配偶者', '1984/01/10', '女', 40)")
         Dim f = OpenForm1()
@@ -301,7 +301,7 @@ Public Class Form1JobsBTests
     End Sub
 
     <Fact>
-    Public Sub J24_scenario_leisure_total_survives_a_change_entry()
+    Public Sub Scenario_leisure_total_survives_a_change_entry()
         Dim f = OpenForm1()
         SelectTab(f, f.maineme_future_lifeeve_tab)
         Dim g As DataGridView = f.maineme_leisure_datalist
@@ -316,7 +316,7 @@ Public Class Form1JobsBTests
     End Sub
 
     <Fact>
-    Public Sub J25_scenario_child_support_and_death_and_care_funds_are_stored()
+    Public Sub Scenario_child_support_and_death_and_care_funds_are_stored()
         AddChild(2, "山田 一郎", "子供１", "2015/06/10", 8)
         Dim f = OpenForm1()
         'お子様への援助（本人万が一と配偶者就労不能）
@@ -344,7 +344,7 @@ Public Class Form1JobsBTests
     End Sub
 
     <Fact>
-    Public Sub J25_scenario_child_support_child_picked_in_the_new_row_is_stored()
+    Public Sub Scenario_child_support_child_picked_in_the_new_row_is_stored()
         AddChild(2, "山田 一郎", "子供１", "2015/06/10", 8)
         Dim f = OpenForm1()
         SelectTab(f, f.maineme_child_lifeeve_tab)
@@ -368,7 +368,7 @@ Public Class Form1JobsBTests
     End Sub
 
     <Fact>
-    Public Sub J26_scenario_school_choices_and_education_cost_are_stored()
+    Public Sub Scenario_school_choices_and_education_cost_are_stored()
         AddChild(2, "山田 一郎", "子供１", "2015/06/10", 8)
         Dim f = OpenForm1()
         EnterAge(f, 1, "8")
@@ -400,7 +400,7 @@ Public Class Form1JobsBTests
     End Sub
 
     <Fact>
-    Public Sub J26_scenario_education_cost_of_a_kindergarten_child_starts_at_school_entry()
+    Public Sub Scenario_education_cost_of_a_kindergarten_child_starts_at_school_entry()
         AddChild(2, "山田 一郎", "子供１", "2019/06/10", 4)
         Exec("UPDATE increase_budget_pay_tbl SET education_up_per = 2 WHERE family_no = 1 AND fami_pat_no = 1")
         Dim f = OpenForm1()
@@ -420,7 +420,7 @@ Public Class Form1JobsBTests
     End Sub
 
     <Fact>
-    Public Sub J26_scenario_education_cost_cleared_counts_as_zero()
+    Public Sub Scenario_education_cost_cleared_counts_as_zero()
         AddChild(2, "山田 一郎", "子供１", "2015/06/10", 8)
         Dim f = OpenForm1()
         EnterAge(f, 1, "8")
@@ -436,7 +436,7 @@ Public Class Form1JobsBTests
     End Sub
 
     <Fact>
-    Public Sub J24_scenario_house_row_left_without_its_total_keeps_the_add_row()
+    Public Sub Scenario_house_row_left_without_its_total_keeps_the_add_row()
         Dim f = OpenForm1()
         SelectTab(f, f.subeme_future_lifeeve_tab)
         Dim g As DataGridView = f.subeme_house_datalist

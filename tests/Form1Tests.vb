@@ -1,5 +1,5 @@
 ''' <summary>
-''' J10: Form2 の「編集」は家族番号とパターン番号を入れて Form1 を開く。Load はプロフィールのタブを埋め、
+''' Form2 の「編集」は家族番号とパターン番号を入れて Form1 を開く。Load はプロフィールのタブを埋め、
 ''' 家族のアイコンを出す。
 ''' </summary>
 Public Class Form1Tests

@@ -2,7 +2,7 @@ Imports System.Data.SqlServerCe
 Imports App = MONEY_BALANCE_PLANNING.My
 
 ''' <summary>
-''' Form1 の一覧の合計（J14・J23・J24）。Form2 の「編集」と同じく家族1・パターン1で Form1 を開き、利用者のように
+''' Form1 の一覧の合計。Form2 の「編集」と同じく家族1・パターン1で Form1 を開き、利用者のように
 ''' 一覧に入力して、合計の欄と表を読む。
 ''' </summary>
 Public Class Form1TotalsTests
@@ -58,7 +58,7 @@ Public Class Form1TotalsTests
     End Sub
 
     <Fact>
-    Public Sub J24_scenario_durable_goods_leisure_and_house_totals_are_stored_for_all_four()
+    Public Sub Scenario_durable_goods_leisure_and_house_totals_are_stored_for_all_four()
         '住宅の合計は配偶者が100歳になる年まで
         Exec("INSERT INTO fam_stru_tbl (family_no, fami_pat_no, fam_stru_no, fam_name, relation_mno, fam_birthday, sex_mno, age) VALUES (1, 1, 2, '山田 花子', '配偶者', '1984/01/10', '女', 40)")
         Dim f = OpenForm1()
@@ -92,7 +92,7 @@ Public Class Form1TotalsTests
     End Sub
 
     <Fact>
-    Public Sub J23_emergency_insurance_contract_age_and_totals_follow_the_contract_year()
+    Public Sub Emergency_insurance_contract_age_and_totals_follow_the_contract_year()
         Dim f = OpenForm1()
         f.main_program_tabcontrol.SelectedTab = f.emergency_tab
         Application.DoEvents()
@@ -112,7 +112,7 @@ Public Class Form1TotalsTests
     End Sub
 
     <Fact>
-    Public Sub J14_living_plan_insurance_totals_are_stored_and_added_up()
+    Public Sub Living_plan_insurance_totals_are_stored_and_added_up()
         Dim f = OpenForm1()
         f.main_program_tabcontrol.SelectedTab = f.financial_assets_tab
         Application.DoEvents()
@@ -134,7 +134,7 @@ Public Class Form1TotalsTests
     End Sub
 
     <Fact>
-    Public Sub J14_financial_asset_and_loan_totals_are_stored()
+    Public Sub Financial_asset_and_loan_totals_are_stored()
         Dim f = OpenForm1()
         f.main_program_tabcontrol.SelectedTab = f.financial_assets_tab
         Application.DoEvents()
@@ -150,7 +150,7 @@ Public Class Form1TotalsTests
     End Sub
 
     <Fact>
-    Public Sub J15_income_totals_follow_the_ages_and_growth_and_add_up_to_the_tab_total()
+    Public Sub Income_totals_follow_the_ages_and_growth_and_add_up_to_the_tab_total()
         Dim f = OpenForm1()
         f.main_program_tabcontrol.SelectedTab = f.income_tab
         Application.DoEvents()
@@ -178,7 +178,7 @@ Public Class Form1TotalsTests
     End Sub
 
     <Fact>
-    Public Sub J16_living_expense_totals_are_stored()
+    Public Sub Living_expense_totals_are_stored()
         Dim f = OpenForm1()
         f.main_program_tabcontrol.SelectedTab = f.pay_tab
         Application.DoEvents()
@@ -196,7 +196,7 @@ Public Class Form1TotalsTests
     End Sub
 
     <Fact>
-    Public Sub J17_life_event_totals_are_stored()
+    Public Sub Life_event_totals_are_stored()
         Dim f = OpenForm1()
         f.main_program_tabcontrol.SelectedTab = f.future_lifeeve_tab
         Application.DoEvents()
@@ -221,7 +221,7 @@ Public Class Form1TotalsTests
     End Sub
 
     <Fact>
-    Public Sub J17_J14_living_plan_rows_get_their_computed_columns()
+    Public Sub Living_plan_rows_get_their_computed_columns()
         Exec("INSERT INTO fam_stru_tbl (family_no, fami_pat_no, fam_stru_no, fam_name, relation_mno, fam_birthday, sex_mno, age) VALUES (1, 1, 2, '山田 一郎', '子供１', '2015/06/10', '男', 8)")
         Exec("UPDATE increase_budget_pay_tbl SET durable_goods_ip_per = 2 WHERE family_no = 1 AND fami_pat_no = 1")
         Dim f = OpenForm1()

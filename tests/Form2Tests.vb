@@ -3,7 +3,7 @@ Imports System.Reflection
 Imports App = MONEY_BALANCE_PLANNING.My
 
 ''' <summary>
-''' J1～J9: 起動画面 Form2（家族と5つのパターン枠、名前・基準日・説明、編集、複製、削除、決算月、エクスポート・
+''' 起動画面 Form2（家族と5つのパターン枠、名前・基準日・説明、編集、複製、削除、決算月、エクスポート・
 ''' インポート、パターンの選択とリストに戻る）。プログラムと同じく既定のインスタンスを開く。
 ''' </summary>
 Public Class Form2Tests
@@ -90,7 +90,7 @@ Public Class Form2Tests
     End Sub
 
     <Fact>
-    Public Sub J1_start_shows_the_last_family_and_its_five_pattern_slots()
+    Public Sub Start_shows_the_last_family_and_its_five_pattern_slots()
         Exec("INSERT INTO family_tbl (family_no, main_name, closing_month) VALUES (2, '佐藤 花子', 9)")
         For p As Integer = 1 To 5
             Exec("INSERT INTO fam_pat_tbl (family_no, fami_pat_no, pat_name) VALUES (2, " & p & ", 'プラン" & p & "')")
@@ -107,7 +107,7 @@ Public Class Form2Tests
     End Sub
 
     <Fact>
-    Public Sub J2_name_date_and_description_typed_into_a_slot_are_saved_on_leaving_each_box()
+    Public Sub Name_date_and_description_typed_into_a_slot_are_saved_on_leaving_each_box()
         Dim f As Form2 = Start()
 
         Type(f, f.pat_sel_pat_name_text2, "老後重視", f.pat_sel_base_date_text2)
@@ -120,7 +120,7 @@ Public Class Form2Tests
     End Sub
 
     <Fact>
-    Public Sub J3_edit_opens_Form1_on_the_slot_and_comes_back_to_the_list()
+    Public Sub Edit_opens_Form1_on_the_slot_and_comes_back_to_the_list()
         Dim f As Form2 = Start()
         Dim opened As String = Nothing
         WhenShown(Function(x) TypeOf x Is Form1,
@@ -143,7 +143,7 @@ Public Class Form2Tests
     End Sub
 
     <Fact>
-    Public Sub J4_copy_puts_the_pattern_into_the_next_slot()
+    Public Sub Copy_puts_the_pattern_into_the_next_slot()
         Dim f As Form2 = Start()
 
         f.copy_btn1.PerformClick()
@@ -155,7 +155,7 @@ Public Class Form2Tests
     End Sub
 
     <Fact>
-    Public Sub J5_delete_asks_first_and_leaves_an_empty_slot_that_can_be_named_and_edited()
+    Public Sub Delete_asks_first_and_leaves_an_empty_slot_that_can_be_named_and_edited()
         Dim f As Form2 = Start()
 
         Answer = DialogResult.No
@@ -186,7 +186,7 @@ Public Class Form2Tests
     End Sub
 
     <Fact>
-    Public Sub J6_closing_month_is_saved_when_it_is_a_number()
+    Public Sub Closing_month_is_saved_when_it_is_a_number()
         Dim f As Form2 = Start()
 
         Type(f, f.closing_month, "6", f.pat_sel_pat_name_text1)
@@ -208,7 +208,7 @@ Public Class Form2Tests
     End Sub
 
     <Fact>
-    Public Sub J7_export_writes_the_family_to_an_encrypted_opd_file()
+    Public Sub Export_writes_the_family_to_an_encrypted_opd_file()
         Dim f As Form2 = Start()
         Dim opd As String = Path.Combine(dir, "family.opd")
         WhenShown(AddressOf IsFileDialog, Sub(d) AnswerFile(d, opd))
@@ -228,7 +228,7 @@ Public Class Form2Tests
     End Sub
 
     <Fact>
-    Public Sub J8_import_adds_the_file_as_a_new_family_and_shows_it()
+    Public Sub Import_adds_the_file_as_a_new_family_and_shows_it()
         Dim f As Form2 = Start()
         'エクスポートと同じ作り方の .opd（家族1）。その後で家族1の枠1の名前を変える
         Dim opd As String = Path.Combine(dir, "family.opd")
@@ -249,7 +249,7 @@ Public Class Form2Tests
     End Sub
 
     <Fact>
-    Public Sub J9_pattern_sel_shows_the_chosen_pattern_and_back_menu_leaves_for_the_list()
+    Public Sub Pattern_sel_shows_the_chosen_pattern_and_back_menu_leaves_for_the_list()
         Exec("UPDATE fam_pat_tbl SET pat_name = 'プラン3', base_date = '2025/01/01', update_date = '2025/02/01', all_income = 1000, all_pay = 800 WHERE family_no = 1 AND fami_pat_no = 3")
         Dim f As Form2 = Start()
 

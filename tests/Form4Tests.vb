@@ -3,13 +3,13 @@ Imports System.Reflection
 Imports App = MONEY_BALANCE_PLANNING.My
 
 ''' <summary>
-''' J30 Form4（公的年金の計算）。Form1 の retirement1_btn と同じく、既定のインスタンスに家族・パターン番号と
+''' Form4（公的年金の計算）。Form1 の retirement1_btn と同じく、既定のインスタンスに家族・パターン番号と
 ''' 本人(1)を入れて開く。月数を入れてカーソルを移すと、計算した年金を出し、pension_cal_tbl に書く。
 ''' </summary>
 Public Class Form4Tests
 
     <Fact>
-    Public Sub J30_basic_pension_is_computed_and_stored()
+    Public Sub Basic_pension_is_computed_and_stored()
         FreshDb()
         AutoCloseMessages()
         'Form1 の retirement1_btn と同じく開く（本人の年金計算）

@@ -4,7 +4,7 @@ Imports System.Xml
 Imports App = MONEY_BALANCE_PLANNING.My
 
 ''' <summary>
-''' J31〜J35: Form1 の出力ボタンは report\ のテンプレートに家族の数字を書き、output\ に保存して Excel で見せる。
+''' Form1 の出力ボタンは report\ のテンプレートに家族の数字を書き、output\ に保存して Excel で見せる。
 ''' 教育費参考資料のボタンは report\ の PDF を開く（Mono では開けず、そのわけをメッセージで知らせる）。
 ''' 家族1・パターン1 に配偶者と、反映が書く年ごとの行（本人の給与 2024 年 500 から毎年 10 ずつ、生活費 300）、
 ''' 金融資産①800（複利 1%）を入れて使う。もしもの時（遺族・障害年金）には何も入れない。
