@@ -6,7 +6,7 @@ Imports App = MONEY_BALANCE_PLANNING.My
 ''' Form1 のお子様の教育、援助・年金・企業手当て、もしもの時、四つのシナリオの今後と
 ''' お子様。Form2 の「編集」と同じく家族1・パターン1で Form1 を開き、利用者のように入力して表を読む。
 ''' </summary>
-Public Class Form1JobsBTests
+Public Class Form1ChildrenAndScenarioTests
     Implements IDisposable
 
     Public Sub New()

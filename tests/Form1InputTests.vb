@@ -6,7 +6,7 @@ Imports App = MONEY_BALANCE_PLANNING.My
 ''' Form1 の入力。Form2 の「編集」と同じく、既定のインスタンスに家族1・パターン1 を入れて開き、
 ''' 利用者と同じくタブを選び、表に入力し、チェックを押して、money.sdf の新しいコピーを読む。
 ''' </summary>
-Public Class Form1JobsATests
+Public Class Form1InputTests
     Implements IDisposable
 
     Public Sub New()
