@@ -1,5 +1,6 @@
 Imports System.Data.SqlServerCe
 Imports MONEY_BALANCE_PLANNING.moneyDataSetTableAdapters
+Imports App = MONEY_BALANCE_PLANNING.My
 
 ''' <summary>
 ''' 反映：Form1 の反映ボタンで Form23 を開き、計算・リセットで年ごとのテーブルを作り直す。
@@ -8,7 +9,7 @@ Public Class CfCalcsTests
 
     'money.sdf のコピーに入力を入れる
     Private Sub Exec(ByVal sql As String)
-        Using conn As New SqlCeConnection("Data Source=|DataDirectory|\money.sdf")
+        Using conn As New SqlCeConnection(App.MySettings.Default.moneyConnectionString)
             conn.Open()
             Dim cmd As SqlCeCommand = conn.CreateCommand()
             cmd.CommandText = sql
@@ -16,20 +17,13 @@ Public Class CfCalcsTests
         End Using
     End Sub
 
-    'Form23 が呼ぶ Form1 などの既定のインスタンス（My.Forms は他のアセンブリから見えないのでリフレクションで取る）
-    Private Function DefaultForm(ByVal name As String) As Object
-        Dim flags = Reflection.BindingFlags.Static Or Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic
-        Dim forms = GetType(Form1).Assembly.GetType("MONEY_BALANCE_PLANNING.My.MyProject").GetProperty("Forms", flags).GetValue(Nothing)
-        Return forms.GetType().GetProperty(name, flags).GetValue(forms)
-    End Function
-
     'Form2 の編集と同じく家族番号・パターン番号を入れた Form1 で、反映ボタンから Form23 を開き、
     '開いた画面で（利用者の操作と同じくメッセージループから）onShown を行う
     Private Sub Reflect(ByVal onShown As Action(Of Form23))
-        Dim f1 As Form1 = DefaultForm("Form1")
+        Dim f1 As Form1 = App.MyProject.Forms.Form1
         f1.plan_sel_family_no.Text = "1"
         f1.sel_fami_pat_no.Text = "1"
-        Dim f23 As Form23 = DefaultForm("Form23")
+        Dim f23 As Form23 = App.MyProject.Forms.Form23
         Dim shown As EventHandler = Sub() f23.BeginInvoke(onShown, f23)
         AddHandler f23.Shown, shown
         Try
@@ -103,7 +97,7 @@ Public Class CfCalcsTests
         FreshDb()
         AutoCloseMessages()
         Exec("INSERT INTO child_edu_tbl (family_no, fami_pat_no, child_edu_no, child_edu_fs_no, ele1_val) VALUES (1, 1, 1, '山田 花子', 30)")
-        Dim f1 As Form1 = DefaultForm("Form1")
+        Dim f1 As Form1 = App.MyProject.Forms.Form1
         f1.plan_sel_family_no.Text = "1"
         f1.sel_fami_pat_no.Text = "1"
         f1.Show()
