@@ -346,6 +346,7 @@ Partial Public Class Form1
         End If
     End Sub
 
+    '高校の教育費の欄の額（空欄や数字でない時は 0）
     Private Function high_school_amount(ByVal text As String) As Double
         If IsNumeric(text) Then
             Return CDbl(text)

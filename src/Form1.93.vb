@@ -62,7 +62,7 @@ Partial Public Class Form1
                     ' The child is already in high school past the first year, so the amount is
                     ' shared evenly over the years left. For example, a 3-year school at grade 2
                     ' with 600000 entered gives 600000 / (3 - 2 + 1) = 300000 per year.
-                    high_school_first_val = Math.Ceiling(high_school_text_val(Me.maininc_chi_edu_high_school_val6.Text) / (edu_mstdt(0).school_age - eme_chi_edu_t6(0).sch_status_grade + 1))
+                    high_school_first_val = Math.Ceiling(high_school_amount(Me.maininc_chi_edu_high_school_val6.Text) / (edu_mstdt(0).school_age - eme_chi_edu_t6(0).sch_status_grade + 1))
                     high_school_next_val = high_school_first_val
                 Else
                     ' Weights the first year against each later year using the master fees. For
@@ -71,8 +71,8 @@ Partial Public Class Form1
                     ' for each later year. Ceiling rounds each share up, so the years can add up
                     ' to slightly more than the amount entered.
                     total_sum = CDbl(edu_mstdt(0).first_year_money + edu_mstdt(0).next_year_money * (edu_mstdt(0).school_age - 1))
-                    high_school_first_val = Math.Ceiling(high_school_text_val(Me.maininc_chi_edu_high_school_val6.Text) * edu_mstdt(0).first_year_money / total_sum)
-                    high_school_next_val = Math.Ceiling(high_school_text_val(Me.maininc_chi_edu_high_school_val6.Text) * edu_mstdt(0).next_year_money / total_sum)
+                    high_school_first_val = Math.Ceiling(high_school_amount(Me.maininc_chi_edu_high_school_val6.Text) * edu_mstdt(0).first_year_money / total_sum)
+                    high_school_next_val = Math.Ceiling(high_school_amount(Me.maininc_chi_edu_high_school_val6.Text) * edu_mstdt(0).next_year_money / total_sum)
                 End If
             ElseIf (eme_chi_edu_t6(0).sch_status_mno = "大学") Then
                 ' A child already at university has no high-school cost left.
@@ -80,8 +80,8 @@ Partial Public Class Form1
                 high_school_next_val = high_school_first_val
             Else
                 total_sum = CDbl(edu_mstdt(0).first_year_money + edu_mstdt(0).next_year_money * (edu_mstdt(0).school_age - 1))
-                high_school_first_val = Math.Ceiling(high_school_text_val(Me.maininc_chi_edu_high_school_val6.Text) * edu_mstdt(0).first_year_money / total_sum)
-                high_school_next_val = Math.Ceiling(high_school_text_val(Me.maininc_chi_edu_high_school_val6.Text) * edu_mstdt(0).next_year_money / total_sum)
+                high_school_first_val = Math.Ceiling(high_school_amount(Me.maininc_chi_edu_high_school_val6.Text) * edu_mstdt(0).first_year_money / total_sum)
+                high_school_next_val = Math.Ceiling(high_school_amount(Me.maininc_chi_edu_high_school_val6.Text) * edu_mstdt(0).next_year_money / total_sum)
             End If
 
             ' Number of years of education inflation applied to a school year. 0 means the cost is
@@ -271,23 +271,23 @@ Partial Public Class Form1
                 If (eme_chi_edu_t7(0).sch_status_grade <> 1) Then
                     ' The entered amount is divided evenly over the years left. For example, a
                     ' 3-year school at grade 3 takes the whole amount in the one remaining year.
-                    high_school_first_val = Math.Ceiling(high_school_text_val(Me.maininc_chi_edu_high_school_val7.Text) / (edu_mstdt(0).school_age - eme_chi_edu_t7(0).sch_status_grade + 1))
+                    high_school_first_val = Math.Ceiling(high_school_amount(Me.maininc_chi_edu_high_school_val7.Text) / (edu_mstdt(0).school_age - eme_chi_edu_t7(0).sch_status_grade + 1))
                     high_school_next_val = high_school_first_val
                 Else
                     ' The amount is split in proportion to the first-year fee and the later-year
                     ' fee, each share rounded up. See the worked figures in the handler for the
                     ' first child box.
                     total_sum = CDbl(edu_mstdt(0).first_year_money + edu_mstdt(0).next_year_money * (edu_mstdt(0).school_age - 1))
-                    high_school_first_val = Math.Ceiling(high_school_text_val(Me.maininc_chi_edu_high_school_val7.Text) * edu_mstdt(0).first_year_money / total_sum)
-                    high_school_next_val = Math.Ceiling(high_school_text_val(Me.maininc_chi_edu_high_school_val7.Text) * edu_mstdt(0).next_year_money / total_sum)
+                    high_school_first_val = Math.Ceiling(high_school_amount(Me.maininc_chi_edu_high_school_val7.Text) * edu_mstdt(0).first_year_money / total_sum)
+                    high_school_next_val = Math.Ceiling(high_school_amount(Me.maininc_chi_edu_high_school_val7.Text) * edu_mstdt(0).next_year_money / total_sum)
                 End If
             ElseIf (eme_chi_edu_t7(0).sch_status_mno = "大学") Then
                 high_school_first_val = 0
                 high_school_next_val = high_school_first_val
             Else
                 total_sum = CDbl(edu_mstdt(0).first_year_money + edu_mstdt(0).next_year_money * (edu_mstdt(0).school_age - 1))
-                high_school_first_val = Math.Ceiling(high_school_text_val(Me.maininc_chi_edu_high_school_val7.Text) * edu_mstdt(0).first_year_money / total_sum)
-                high_school_next_val = Math.Ceiling(high_school_text_val(Me.maininc_chi_edu_high_school_val7.Text) * edu_mstdt(0).next_year_money / total_sum)
+                high_school_first_val = Math.Ceiling(high_school_amount(Me.maininc_chi_edu_high_school_val7.Text) * edu_mstdt(0).first_year_money / total_sum)
+                high_school_next_val = Math.Ceiling(high_school_amount(Me.maininc_chi_edu_high_school_val7.Text) * edu_mstdt(0).next_year_money / total_sum)
             End If
 
             Dim count As Double = 0
@@ -409,13 +409,5 @@ Partial Public Class Form1
             cals.maininc_chi_edu_all_cal(Me)
         End If
     End Sub
-
-    ' An empty or non-numeric cost box counts as zero.
-    Private Function high_school_text_val(ByVal text As String) As Double
-        If (Not IsNumeric(text)) Then
-            Return 0
-        End If
-        Return CDbl(text)
-    End Function
 
 End Class
