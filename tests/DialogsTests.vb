@@ -41,14 +41,6 @@ Public Class DialogsTests
         End Using
     End Function
 
-    '入力欄を離れた時の検証（Validating で値を行へ、Validated で Handles でつないだ処理）を起こす
-    Private Shared Sub RaiseValidated(ByVal c As Control)
-        Dim ce As New System.ComponentModel.CancelEventArgs
-        GetType(Control).GetMethod("OnValidating", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {ce})
-        Assert.False(ce.Cancel)
-        GetType(Control).GetMethod("OnValidated", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {EventArgs.Empty})
-    End Sub
-
     '編集中の Form1（Form2 の編集ボタンと同じ値）
     Private Shared Function OpenForm1() As Form1
         App.MyProject.Forms.Form1.plan_sel_family_no.Text = 1

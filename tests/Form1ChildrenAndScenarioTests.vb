@@ -67,12 +67,6 @@ Public Class Form1ChildrenAndScenarioTests
         Application.DoEvents()
     End Sub
 
-    '入力欄を離れた時の検証（Validating、Validated）を起こす
-    Private Shared Sub RaiseValidated(ByVal c As Control)
-        GetType(Control).GetMethod("OnValidating", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {New System.ComponentModel.CancelEventArgs})
-        GetType(Control).GetMethod("OnValidated", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {EventArgs.Empty})
-    End Sub
-
     'コンボで選んで、次の入力欄へ移る
     Private Shared Sub Choose(ByVal combo As ComboBox, ByVal text As String, ByVal [next] As Control)
         combo.Focus()
@@ -426,9 +420,9 @@ Public Class Form1ChildrenAndScenarioTests
         EnterAge(f, 1, "8")
         SelectTab(f, f.maininc_child_lifeeve_tab)
         Type(f.maininc_chi_edu_ele_school_val1, "1200000", f.maininc_chi_edu_mid_school_val1)
-        '教育費を消して離れる（Validated）と、0 として計算し直す
+        '教育費を消して Validated が起きると、0 として計算し直す（Mono のバインドは空欄を Validating で戻すので、Validated だけを起こす）
         f.maininc_chi_edu_ele_school_val1.Text = ""
-        RaiseValidated(f.maininc_chi_edu_ele_school_val1)
+        GetType(Control).GetMethod("OnValidated", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.maininc_chi_edu_ele_school_val1, New Object() {EventArgs.Empty})
         Dim where As String = " FROM eme_chi_edu_tbl WHERE family_no = 1 AND fami_pat_no = 1 AND emergency_pat_no = 3 AND child_edu_no = 1"
         Assert.Equal(0, CInt(Scalar("SELECT ele2_val" & where)))
         Assert.Equal(0, CInt(Scalar("SELECT upall_val" & where)))

@@ -60,14 +60,6 @@ Public Class Form1InputTests
         Assert.Equal(text, Convert.ToString(g(col, 0).Value))
     End Sub
 
-    '入力欄を離れた時の検証（Validating、Validated）を起こす
-    Private Shared Sub RaiseValidated(ByVal c As Control)
-        Dim ce As New System.ComponentModel.CancelEventArgs
-        GetType(Control).GetMethod("OnValidating", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {ce})
-        Assert.False(ce.Cancel)
-        GetType(Control).GetMethod("OnValidated", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {EventArgs.Empty})
-    End Sub
-
     '編集中のセルでキーを押す（Esc や Enter は一覧が受け取る）
     Private Shared Sub PressKey(ByVal g As DataGridView, ByVal key As Keys)
         GetType(DataGridView).GetMethod("ProcessDialogKey", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(g, New Object() {key})

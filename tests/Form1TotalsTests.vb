@@ -51,12 +51,6 @@ Public Class Form1TotalsTests
         Return f
     End Function
 
-    '入力欄を離れた時の検証（Validating、Validated）を起こす
-    Private Shared Sub RaiseValidated(ByVal c As Control)
-        GetType(Control).GetMethod("OnValidating", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, New Object() {New System.ComponentModel.CancelEventArgs})
-        GetType(Control).GetMethod("OnValidated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, New Object() {EventArgs.Empty})
-    End Sub
-
     <Fact>
     Public Sub Scenario_durable_goods_leisure_and_house_totals_are_stored_for_all_four()
         '住宅の合計は配偶者が100歳になる年まで

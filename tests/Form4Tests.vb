@@ -51,12 +51,4 @@ Public Class Form4Tests
         End Try
     End Sub
 
-    '入力欄を離れた時の検証（Validating で値を行へ、Validated で Handles でつないだ処理）を起こす
-    Private Shared Sub RaiseValidated(ByVal c As Control)
-        Dim ce As New System.ComponentModel.CancelEventArgs
-        GetType(Control).GetMethod("OnValidating", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {ce})
-        Assert.False(ce.Cancel)
-        GetType(Control).GetMethod("OnValidated", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {EventArgs.Empty})
-    End Sub
-
 End Class

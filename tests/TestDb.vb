@@ -40,6 +40,14 @@ Module TestDb
         Next
     End Sub
 
+    '入力欄を離れた時の検証（Validating で値を行へ、Validated で Handles でつないだ処理）を起こす
+    Public Sub RaiseValidated(ByVal c As Control)
+        Dim ce As New System.ComponentModel.CancelEventArgs
+        GetType(Control).GetMethod("OnValidating", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, New Object() {ce})
+        Assert.False(ce.Cancel)
+        GetType(Control).GetMethod("OnValidated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, New Object() {EventArgs.Empty})
+    End Sub
+
     '利用者と同じく、セルに入って文字を入れ、隣のセルへ移る（移れたら True）
     Public Function TypeCell(ByVal g As DataGridView, ByVal col As Integer, ByVal row As Integer, ByVal text As String) As Boolean
         g.Focus()
