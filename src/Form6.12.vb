@@ -218,6 +218,7 @@ Partial Public Class Form6
 
     End Sub
 
+    '金額の欄の値（空欄は 0）
     Private Function box_val(ByVal box As System.Windows.Forms.TextBox) As Integer
         If box.Text.Trim() = "" Then Return 0
         Return CInt(box.Text)

@@ -63,8 +63,8 @@ Partial Public Class Form8
         Eme_chi_edu_tblTableAdapter.ele1_upval_up(ele1_upval, (CInt(family_no_text.Text)), (CInt(fami_pat_no_text.Text)), (CInt(eme_chi_edu_tbl.Item(0).emergency_pat_no)), (CInt(eme_chi_edu_tbl.Item(0).child_edu_no)))
 
 
-        ' Each of the six boxes must be empty or hold a whole number, or the conversion throws. The sum is shown in the
-        ' label and then read back from it for saving.
+        ' Each of the six boxes must be empty or hold a whole number, or the conversion throws.
+        ' The sum is shown in the label and then read back from it for saving.
         ele_all_val.Text = box_val(ele1_val_text.Text) + box_val(ele2_val_text.Text) + box_val(ele3_val_text.Text) + box_val(ele4_val_text.Text) + box_val(ele5_val_text.Text) + box_val(ele6_val_text.Text)
         Eme_chi_edu_tblTableAdapter.ele_school_val_up((CInt(ele_all_val.Text)), (CInt(family_no_text.Text)), (CInt(fami_pat_no_text.Text)), (CInt(eme_chi_edu_tbl.Item(0).emergency_pat_no)), (CInt(eme_chi_edu_tbl.Item(0).child_edu_no)))
 
@@ -158,10 +158,9 @@ Partial Public Class Form8
         End If
     End Sub
 
+    '金額の欄の値（空欄は 0）
     Private Function box_val(ByVal t As String) As Integer
-        If t Is Nothing OrElse t.Trim() = "" Then
-            Return 0
-        End If
+        If t.Trim() = "" Then Return 0
         Return CInt(t)
     End Function
 End Class
