@@ -40,7 +40,7 @@ Partial Public Class Form1
         Do Until strName = ""
             Try
                 strName = book.Name.ToString
-            Catch exClosed As Exception
+            Catch comEx As System.Runtime.InteropServices.COMException
                 strName = ""
             End Try
             System.Windows.Forms.Application.DoEvents()
@@ -99,7 +99,7 @@ Partial Public Class Form1
             Do Until strName = ""
                 Try
                     strName = book.Name.ToString
-                Catch exClosed As Exception
+                Catch comEx As System.Runtime.InteropServices.COMException
                     strName = ""
                 End Try
                 System.Windows.Forms.Application.DoEvents()
@@ -143,7 +143,7 @@ Partial Public Class Form1
         Do Until strName = ""
             Try
                 strName = book.Name.ToString
-            Catch exClosed As Exception
+            Catch comEx As System.Runtime.InteropServices.COMException
                 strName = ""
             End Try
             System.Windows.Forms.Application.DoEvents()
@@ -201,7 +201,7 @@ Partial Public Class Form1
             Do Until strName = ""
                 Try
                     strName = book.Name.ToString
-                Catch exClosed As Exception
+                Catch comEx As System.Runtime.InteropServices.COMException
                     strName = ""
                 End Try
                 System.Windows.Forms.Application.DoEvents()

@@ -44,7 +44,7 @@ Partial Public Class Form1
         Do Until strName = ""
             Try
                 strName = book.Name.ToString
-            Catch exClosed As Exception
+            Catch comEx As System.Runtime.InteropServices.COMException
                 strName = ""
             End Try
             System.Windows.Forms.Application.DoEvents()
