@@ -1,4 +1,3 @@
-Imports System.Data.SqlServerCe
 Imports MONEY_BALANCE_PLANNING.moneyDataSetTableAdapters
 Imports App = MONEY_BALANCE_PLANNING.My
 
@@ -6,16 +5,6 @@ Imports App = MONEY_BALANCE_PLANNING.My
 ''' 反映：Form1 の反映ボタンで Form23 を開き、計算・リセットで年ごとのテーブルを作り直す。
 ''' </summary>
 Public Class CfCalcsTests
-
-    'money.sdf のコピーに入力を入れる
-    Private Sub Exec(ByVal sql As String)
-        Using conn As New SqlCeConnection(App.MySettings.Default.moneyConnectionString)
-            conn.Open()
-            Dim cmd As SqlCeCommand = conn.CreateCommand()
-            cmd.CommandText = sql
-            cmd.ExecuteNonQuery()
-        End Using
-    End Sub
 
     'Form2 の編集と同じく家族番号・パターン番号を入れた Form1 で、反映ボタンから Form23 を開き、
     '開いた画面で（利用者の操作と同じくメッセージループから）onShown を行う

@@ -61,15 +61,15 @@ Public Class CommonTests
 
     <Fact>
     Public Sub patCopy_and_patDel_touch_only_that_pattern_in_every_plan_table()
-        Form2Tests.Exec("INSERT INTO loan_tbl (family_no, fami_pat_no, loan_no, loan_mno) VALUES (1, 1, 1, 'A銀行'), (1, 3, 1, 'C銀行'), (2, 1, 1, 'B銀行')")
-        Form2Tests.Exec("INSERT INTO houseyear_tbl (family_no, fami_pat_no) VALUES (1, 1), (1, 1)")
+        Exec("INSERT INTO loan_tbl (family_no, fami_pat_no, loan_no, loan_mno) VALUES (1, 1, 1, 'A銀行'), (1, 3, 1, 'C銀行'), (2, 1, 1, 'B銀行')")
+        Exec("INSERT INTO houseyear_tbl (family_no, fami_pat_no) VALUES (1, 1), (1, 1)")
         Dim tables As String() = {"fam_pat_tbl", "fam_stru_tbl", "emergency_pat_tbl", "arrd_found_tbl", "increase_budget_pay_tbl", "pension_cal_tbl", "surpen_fai_tbl", "loan_tbl", "houseyear_tbl"}
 
         '複製ボタンと同じ：枠2を消して、枠1を枠2へ
         obj.patDel("\money.sdf", 1, 2)
         obj.patCopy(1, 1)
         Assert.Equal(tables.Select(Function(t) Count(t, 1, 1)), tables.Select(Function(t) Count(t, 1, 2)))
-        Assert.Equal("A銀行", Form2Tests.Scalar("SELECT loan_mno FROM loan_tbl WHERE family_no = 1 AND fami_pat_no = 2"))
+        Assert.Equal("A銀行", Scalar("SELECT loan_mno FROM loan_tbl WHERE family_no = 1 AND fami_pat_no = 2"))
 
         '消した枠は、使われていない枠（5）と同じ行になる
         obj.patDel("\money.sdf", 1, 1)
@@ -82,7 +82,7 @@ Public Class CommonTests
 
     <Fact>
     Public Sub dataOut_then_dataReads_adds_the_rows_as_a_new_family_and_a_wrong_password_fails()
-        Form2Tests.Exec("INSERT INTO loan_tbl (family_no, fami_pat_no, loan_no, loan_mno) VALUES (1, 2, 1, 'A銀行')")
+        Exec("INSERT INTO loan_tbl (family_no, fami_pat_no, loan_no, loan_mno) VALUES (1, 2, 1, 'A銀行')")
         Dim enc As String = Path.Combine(dir, "out.opd")
         Dim back As String = Path.Combine(dir, "back.enc")
         Using dialog As New SaveFileDialog With {.FileName = Path.Combine(dir, "plain.opd")}
@@ -99,10 +99,10 @@ Public Class CommonTests
         obj.DecryptFile(enc, back, "YOUR_PASSWORD")
         obj.dataReads(back, False, "1")
 
-        Assert.Equal("山田 太郎", Form2Tests.Scalar("SELECT main_name FROM family_tbl WHERE family_no = 2"))
+        Assert.Equal("山田 太郎", Scalar("SELECT main_name FROM family_tbl WHERE family_no = 2"))
         Dim tables As String() = {"fam_pat_tbl", "fam_stru_tbl", "emergency_pat_tbl", "arrd_found_tbl", "increase_budget_pay_tbl", "pension_cal_tbl", "surpen_fai_tbl", "loan_tbl"}
         Assert.Equal(tables.Select(Function(t) Count(t, 1)), tables.Select(Function(t) Count(t, 2)))
-        Assert.Equal("A銀行", Form2Tests.Scalar("SELECT loan_mno FROM loan_tbl WHERE family_no = 2 AND fami_pat_no = 2"))
+        Assert.Equal("A銀行", Scalar("SELECT loan_mno FROM loan_tbl WHERE family_no = 2 AND fami_pat_no = 2"))
         Assert.False(File.Exists(back))
     End Sub
 

@@ -1,4 +1,3 @@
-Imports System.Data.SqlServerCe
 Imports System.Reflection
 Imports App = MONEY_BALANCE_PLANNING.My
 
@@ -22,24 +21,6 @@ Public Class DialogsTests
             f.Dispose()
         Next
     End Sub
-
-    Private Shared Sub Exec(ByVal sql As String)
-        Using conn As New SqlCeConnection(App.MySettings.Default.moneyConnectionString)
-            conn.Open()
-            Using cmd As New SqlCeCommand(sql, conn)
-                cmd.ExecuteNonQuery()
-            End Using
-        End Using
-    End Sub
-
-    Private Shared Function Scalar(ByVal sql As String) As Object
-        Using conn As New SqlCeConnection(App.MySettings.Default.moneyConnectionString)
-            conn.Open()
-            Using cmd As New SqlCeCommand(sql, conn)
-                Return cmd.ExecuteScalar()
-            End Using
-        End Using
-    End Function
 
     '編集中の Form1（Form2 の編集ボタンと同じ値）
     Private Shared Function OpenForm1() As Form1

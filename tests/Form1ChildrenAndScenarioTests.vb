@@ -1,6 +1,4 @@
-Imports System.Data.SqlServerCe
 Imports System.Reflection
-Imports App = MONEY_BALANCE_PLANNING.My
 
 ''' <summary>
 ''' Form1 のお子様の教育、援助・年金・企業手当て、もしもの時、四つのシナリオの今後と
@@ -19,24 +17,6 @@ Public Class Form1ChildrenAndScenarioTests
             f.Dispose()
         Next
     End Sub
-
-    Private Shared Sub Exec(ByVal sql As String)
-        Using conn As New SqlCeConnection(App.MySettings.Default.moneyConnectionString)
-            conn.Open()
-            Using cmd As New SqlCeCommand(sql, conn)
-                cmd.ExecuteNonQuery()
-            End Using
-        End Using
-    End Sub
-
-    Private Shared Function Scalar(ByVal sql As String) As Object
-        Using conn As New SqlCeConnection(App.MySettings.Default.moneyConnectionString)
-            conn.Open()
-            Using cmd As New SqlCeCommand(sql, conn)
-                Return cmd.ExecuteScalar()
-            End Using
-        End Using
-    End Function
 
     'Form2 の「編集」と同じ値で開く
     Private Shared Function OpenForm1() As Form1

@@ -1,6 +1,3 @@
-Imports System.Data.SqlServerCe
-Imports App = MONEY_BALANCE_PLANNING.My
-
 ''' <summary>
 ''' Form1 の一覧の合計。Form2 の「編集」と同じく家族1・パターン1で Form1 を開き、利用者のように
 ''' 一覧に入力して、合計の欄と表を読む。
@@ -18,24 +15,6 @@ Public Class Form1TotalsTests
             f.Dispose()
         Next
     End Sub
-
-    Private Shared Sub Exec(ByVal sql As String)
-        Using conn As New SqlCeConnection(App.MySettings.Default.moneyConnectionString)
-            conn.Open()
-            Using cmd As New SqlCeCommand(sql, conn)
-                cmd.ExecuteNonQuery()
-            End Using
-        End Using
-    End Sub
-
-    Private Shared Function Scalar(ByVal sql As String) As Object
-        Using conn As New SqlCeConnection(App.MySettings.Default.moneyConnectionString)
-            conn.Open()
-            Using cmd As New SqlCeCommand(sql, conn)
-                Return cmd.ExecuteScalar()
-            End Using
-        End Using
-    End Function
 
     Private Shared Function Pattern(ByVal col As String) As Object
         Return Scalar("SELECT " & col & " FROM fam_pat_tbl WHERE family_no = 1 AND fami_pat_no = 1")

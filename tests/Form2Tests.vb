@@ -1,4 +1,3 @@
-Imports System.Data.SqlServerCe
 Imports System.Reflection
 Imports App = MONEY_BALANCE_PLANNING.My
 
@@ -21,24 +20,6 @@ Public Class Form2Tests
             f.Dispose()
         Next
     End Sub
-
-    Friend Shared Sub Exec(ByVal sql As String)
-        Using conn As New SqlCeConnection(App.MySettings.Default.moneyConnectionString)
-            conn.Open()
-            Using cmd As New SqlCeCommand(sql, conn)
-                cmd.ExecuteNonQuery()
-            End Using
-        End Using
-    End Sub
-
-    Friend Shared Function Scalar(ByVal sql As String) As Object
-        Using conn As New SqlCeConnection(App.MySettings.Default.moneyConnectionString)
-            conn.Open()
-            Using cmd As New SqlCeCommand(sql, conn)
-                Return cmd.ExecuteScalar()
-            End Using
-        End Using
-    End Function
 
     Friend Shared Function Count(ByVal tableAndWhere As String) As Integer
         Return CInt(Scalar("SELECT COUNT(*) FROM " & tableAndWhere))

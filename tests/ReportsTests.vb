@@ -1,7 +1,5 @@
-Imports System.Data.SqlServerCe
 Imports System.Reflection
 Imports System.Xml
-Imports App = MONEY_BALANCE_PLANNING.My
 
 ''' <summary>
 ''' Form1 の出力ボタンは report\ のテンプレートに家族の数字を書き、output\ に保存して Excel で見せる。
@@ -48,15 +46,6 @@ Public Class ReportsTests
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             If f.GetType().Assembly.GetName().Name = "Microsoft.Office.Interop.Excel" Then f.Close()
         Next
-    End Sub
-
-    Private Shared Sub Exec(ByVal sql As String)
-        Using conn As New SqlCeConnection(App.MySettings.Default.moneyConnectionString)
-            conn.Open()
-            Using cmd As New SqlCeCommand(sql, conn)
-                cmd.ExecuteNonQuery()
-            End Using
-        End Using
     End Sub
 
     Private Shared ReadOnly AppPath As String = AppDomain.CurrentDomain.BaseDirectory.TrimEnd(Path.DirectorySeparatorChar)

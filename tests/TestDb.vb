@@ -40,6 +40,26 @@ Module TestDb
         Next
     End Sub
 
+    'money.sdf のコピーに SQL を実行する
+    Public Sub Exec(ByVal sql As String)
+        Using conn As New System.Data.SqlServerCe.SqlCeConnection(MONEY_BALANCE_PLANNING.My.MySettings.Default.moneyConnectionString)
+            conn.Open()
+            Using cmd As New System.Data.SqlServerCe.SqlCeCommand(sql, conn)
+                cmd.ExecuteNonQuery()
+            End Using
+        End Using
+    End Sub
+
+    'money.sdf のコピーから値を一つ読む
+    Public Function Scalar(ByVal sql As String) As Object
+        Using conn As New System.Data.SqlServerCe.SqlCeConnection(MONEY_BALANCE_PLANNING.My.MySettings.Default.moneyConnectionString)
+            conn.Open()
+            Using cmd As New System.Data.SqlServerCe.SqlCeCommand(sql, conn)
+                Return cmd.ExecuteScalar()
+            End Using
+        End Using
+    End Function
+
     '入力欄を離れた時の検証（Validating で値を行へ、Validated で Handles でつないだ処理）を起こす
     Public Sub RaiseValidated(ByVal c As Control)
         Dim ce As New System.ComponentModel.CancelEventArgs
