@@ -8,8 +8,9 @@ Partial Public Class Form6
 
 #Region "子供の教育計算処理"
     ''' <summary>
-    ''' Saves an edit to the third preschool field, then rebuilds the raised cost, the preschool
-    ''' total and the overall totals. Finally it refreshes Form1 and recalculates the plan.
+    ''' Saves an edit to the third pre-university (大学準備) field, then rebuilds the raised cost, the
+    ''' 大学準備 total and the overall totals, which leave the 大学準備 years out in every handler.
+    ''' Finally it refreshes Form1 and recalculates the plan.
     ''' </summary>
     Private Sub preuni3_val_text_Validated(sender As System.Object, e As System.EventArgs) Handles preuni3_val_text.Validated
         ' EndEdit and then UpdateAll must come first. The queries below read rows back from the

@@ -10,8 +10,8 @@ Partial Public Class Form8
     Friend WithEvents preuni2_val_text As System.Windows.Forms.TextBox
 
     ''' <summary>
-    ''' Projects the first preschool-year cost with the education rate and saves it. Then it
-    ''' recomputes and saves the preschool sum and both overall education totals, and refreshes the
+    ''' Projects the first pre-university (大学準備) year's cost with the education rate and saves it.
+    ''' Then it recomputes and saves the 大学準備 sum and both overall education totals, and refreshes the
     ''' Form1 tables for the current status.
     ''' </summary>
     Private Sub preuni1_val_text_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles preuni1_val_text.Validated
@@ -46,7 +46,7 @@ Partial Public Class Form8
 
         Eme_chi_edu_tblTableAdapter.preuni1_upval_up(up_val, family_no_text.Text, fami_pat_no_text.Text, eme_chi_edu_tbl(0).emergency_pat_no, eme_chi_edu_tbl(0).child_edu_no)
 
-        ' Sums the six entered preschool-year values, not their projections. The label then holds
+        ' Sums the six entered 大学準備 values, not their projections. The label then holds
         ' the result as text.
         preuni_all_val.Text = box_val(preuni1_val_text.Text) + box_val(preuni2_val_text.Text) + box_val(preuni3_val_text.Text) + box_val(preuni4_val_text.Text) + _
         box_val(preuni5_val_text.Text) + box_val(preuni6_val_text.Text)
@@ -54,7 +54,7 @@ Partial Public Class Form8
 
         Dim chi_edu_all_val As Integer, chi_edu_all_upval As Integer
         ' Read again after the two updates above so the sums include the new preuni1 projection
-        ' and preschool total. With no rows both totals stay 0, and 0 is saved.
+        ' and 大学準備 total. With no rows both totals stay 0, and 0 is saved.
         Dim eme_chi_edu_tbl1 = Eme_chi_edu_tblTableAdapter.GetData(family_no_text.Text, fami_pat_no_text.Text, edu_type.Text, status_type.Text)
         If eme_chi_edu_tbl1.Rows.Count > 0 Then
             For i As Integer = 0 To eme_chi_edu_tbl1.Rows.Count - 1
