@@ -74,11 +74,13 @@ Partial Public Class Form1
 
             p.StartInfo = psi
 
-            ' WaitForExit blocks this screen until the viewer closes. Start returns False when no
-            ' new process was started.
+            ' The loop waits for the viewer to close while DoEvents keeps this screen responding.
+            ' Start returns False when no new process was started.
             If p.Start Then
                 'プロセスの終了を待つ場合
-                p.WaitForExit()
+                Do Until p.WaitForExit(100)
+                    System.Windows.Forms.Application.DoEvents()
+                Loop
 
             Else
                 MessageBox.Show("起動に失敗しました。", "エラー", MessageBoxButtons.OK)

@@ -408,13 +408,15 @@ Partial Public Class Form1
             End With
 
             ' UseShellExecute is left at its default of true, so the PDF opens in the viewer
-            ' associated with .pdf. WaitForExit runs on the UI thread, so the form stops
-            ' responding until that viewer closes.
+            ' associated with .pdf. The wait loop runs DoEvents, so the form keeps responding
+            ' until that viewer closes.
             myProcess.StartInfo = psi
             '起動します
             If myProcess.Start() Then
                 'プロセスの終了を待機します
-                myProcess.WaitForExit()
+                Do Until myProcess.WaitForExit(100)
+                    System.Windows.Forms.Application.DoEvents()
+                Loop
             Else
                 ' Start returns False when no new process was started, for example when an already
                 ' running viewer takes the file. This message can therefore appear even though the
@@ -449,7 +451,9 @@ Partial Public Class Form1
             '起動します
             If myProcess.Start() Then
                 'プロセスの終了を待機します
-                myProcess.WaitForExit()
+                Do Until myProcess.WaitForExit(100)
+                    System.Windows.Forms.Application.DoEvents()
+                Loop
             Else
                 MessageBox.Show("起動に失敗しました。", "エラー", MessageBoxButtons.OK)
             End If
@@ -480,7 +484,9 @@ Partial Public Class Form1
             '起動します
             If myProcess.Start() Then
                 'プロセスの終了を待機します
-                myProcess.WaitForExit()
+                Do Until myProcess.WaitForExit(100)
+                    System.Windows.Forms.Application.DoEvents()
+                Loop
             Else
                 MessageBox.Show("起動に失敗しました。", "エラー", MessageBoxButtons.OK)
             End If
@@ -509,7 +515,9 @@ Partial Public Class Form1
             '起動します
             If myProcess.Start() Then
                 'プロセスの終了を待機します
-                myProcess.WaitForExit()
+                Do Until myProcess.WaitForExit(100)
+                    System.Windows.Forms.Application.DoEvents()
+                Loop
             Else
                 MessageBox.Show("起動に失敗しました。", "エラー", MessageBoxButtons.OK)
             End If
@@ -538,7 +546,9 @@ Partial Public Class Form1
             '起動します
             If myProcess.Start() Then
                 'プロセスの終了を待機します
-                myProcess.WaitForExit()
+                Do Until myProcess.WaitForExit(100)
+                    System.Windows.Forms.Application.DoEvents()
+                Loop
             Else
                 MessageBox.Show("起動に失敗しました。", "エラー", MessageBoxButtons.OK)
             End If
@@ -567,7 +577,9 @@ Partial Public Class Form1
             '起動します
             If myProcess.Start() Then
                 'プロセスの終了を待機します
-                myProcess.WaitForExit()
+                Do Until myProcess.WaitForExit(100)
+                    System.Windows.Forms.Application.DoEvents()
+                Loop
             Else
                 MessageBox.Show("起動に失敗しました。", "エラー", MessageBoxButtons.OK)
             End If
@@ -598,7 +610,9 @@ Partial Public Class Form1
             '起動します
             If myProcess.Start() Then
                 'プロセスの終了を待機します
-                myProcess.WaitForExit()
+                Do Until myProcess.WaitForExit(100)
+                    System.Windows.Forms.Application.DoEvents()
+                Loop
             Else
                 MessageBox.Show("起動に失敗しました。", "エラー", MessageBoxButtons.OK)
             End If

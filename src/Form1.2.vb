@@ -363,8 +363,8 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' This opens the reference PDF through the shell's file association. WaitForExit holds the UI
-    ''' thread, so this form does not respond until the viewer process ends. Start returns False
+    ''' This opens the reference PDF through the shell's file association. The wait loop runs
+    ''' DoEvents, so this form keeps responding until the viewer process ends. Start returns False
     ''' when no new process is started. A missing file raises Win32Exception, which the Catch here
     ''' shows as well.
     ''' </summary>
@@ -384,7 +384,9 @@ Partial Public Class Form1
             process.StartInfo = processpsinfo
 
             If process.Start() Then
-                process.WaitForExit()
+                Do Until process.WaitForExit(100)
+                    System.Windows.Forms.Application.DoEvents()
+                Loop
             Else
                 MessageBox.Show("起動に失敗しました。", "エラー", MessageBoxButtons.OK)
             End If
@@ -415,7 +417,9 @@ Partial Public Class Form1
             process.StartInfo = processpsinfo
 
             If process.Start() Then
-                process.WaitForExit()
+                Do Until process.WaitForExit(100)
+                    System.Windows.Forms.Application.DoEvents()
+                Loop
             Else
                 MessageBox.Show("起動に失敗しました。", "エラー", MessageBoxButtons.OK)
             End If
@@ -446,7 +450,9 @@ Partial Public Class Form1
             process.StartInfo = processpsinfo
 
             If process.Start() Then
-                process.WaitForExit()
+                Do Until process.WaitForExit(100)
+                    System.Windows.Forms.Application.DoEvents()
+                Loop
             Else
                 MessageBox.Show("起動に失敗しました。", "エラー", MessageBoxButtons.OK)
             End If
@@ -477,7 +483,9 @@ Partial Public Class Form1
             process.StartInfo = processpsinfo
 
             If process.Start() Then
-                process.WaitForExit()
+                Do Until process.WaitForExit(100)
+                    System.Windows.Forms.Application.DoEvents()
+                Loop
             Else
                 MessageBox.Show("起動に失敗しました。", "エラー", MessageBoxButtons.OK)
             End If
@@ -508,7 +516,9 @@ Partial Public Class Form1
             process.StartInfo = processpsinfo
 
             If process.Start() Then
-                process.WaitForExit()
+                Do Until process.WaitForExit(100)
+                    System.Windows.Forms.Application.DoEvents()
+                Loop
             Else
                 MessageBox.Show("起動に失敗しました。", "エラー", MessageBoxButtons.OK)
             End If
@@ -539,7 +549,9 @@ Partial Public Class Form1
             process.StartInfo = processpsinfo
 
             If process.Start() Then
-                process.WaitForExit()
+                Do Until process.WaitForExit(100)
+                    System.Windows.Forms.Application.DoEvents()
+                Loop
             Else
                 MessageBox.Show("起動に失敗しました。", "エラー", MessageBoxButtons.OK)
             End If
@@ -570,7 +582,9 @@ Partial Public Class Form1
             process.StartInfo = processpsinfo
 
             If process.Start() Then
-                process.WaitForExit()
+                Do Until process.WaitForExit(100)
+                    System.Windows.Forms.Application.DoEvents()
+                Loop
             Else
                 MessageBox.Show("起動に失敗しました。", "エラー", MessageBoxButtons.OK)
             End If

@@ -324,7 +324,9 @@ Partial Public Class Form1
             '起動
             If p.Start() Then
                 'プロセスが終了するまで待機
-                p.WaitForExit()
+                Do Until p.WaitForExit(100)
+                    System.Windows.Forms.Application.DoEvents()
+                Loop
             Else
                 ' Start returns False when no new process was started, for example when an
                 ' existing viewer handles the file.

@@ -354,10 +354,10 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Opens the reference PDF through its file association. WaitForExit blocks the form until the
-    ''' started process ends. Start returns False when no new process is started, which shows the
-    ''' failure message. An exception from Start (Win32Exception for a missing file or
-    ''' viewer) shows its message.
+    ''' Opens the reference PDF through its file association. The wait loop keeps the form
+    ''' responding until the started process ends. Start returns False when no new process is
+    ''' started, which shows the failure message. An exception from Start (Win32Exception for a
+    ''' missing file or viewer) shows its message.
     ''' </summary>
     Private Sub maineme_chi_edu_school_test_val_btn2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles maineme_chi_edu_school_test_val_btn2.Click
         Dim pi As New System.Diagnostics.ProcessStartInfo()
@@ -374,7 +374,9 @@ Partial Public Class Form1
             pro.StartInfo = pi
             If pro.Start() Then
                 'プロセスの終了を待機（必要なし時は記載しない）
-                pro.WaitForExit()
+                Do Until pro.WaitForExit(100)
+                    System.Windows.Forms.Application.DoEvents()
+                Loop
             Else
                 MessageBox.Show("起動に失敗しました。", "エラー", MessageBoxButtons.OK)
             End If
@@ -400,7 +402,9 @@ Partial Public Class Form1
             pro.StartInfo = pi
             If pro.Start() Then
                 'プロセスの終了を待機（必要なし時は記載しない）
-                pro.WaitForExit()
+                Do Until pro.WaitForExit(100)
+                    System.Windows.Forms.Application.DoEvents()
+                Loop
             Else
                 MessageBox.Show("起動に失敗しました。", "エラー", MessageBoxButtons.OK)
             End If
@@ -422,7 +426,9 @@ Partial Public Class Form1
             pro.StartInfo = pi
             If pro.Start() Then
                 'プロセスの終了を待機（必要なし時は記載しない）
-                pro.WaitForExit()
+                Do Until pro.WaitForExit(100)
+                    System.Windows.Forms.Application.DoEvents()
+                Loop
             Else
                 MessageBox.Show("起動に失敗しました。", "エラー", MessageBoxButtons.OK)
             End If
@@ -444,7 +450,9 @@ Partial Public Class Form1
             pro.StartInfo = pi
             If pro.Start() Then
                 'プロセスの終了を待機（必要なし時は記載しない）
-                pro.WaitForExit()
+                Do Until pro.WaitForExit(100)
+                    System.Windows.Forms.Application.DoEvents()
+                Loop
             Else
                 MessageBox.Show("起動に失敗しました。", "エラー", MessageBoxButtons.OK)
             End If
@@ -466,7 +474,9 @@ Partial Public Class Form1
             pro.StartInfo = pi
             If pro.Start() Then
                 'プロセスの終了を待機（必要なし時は記載しない）
-                pro.WaitForExit()
+                Do Until pro.WaitForExit(100)
+                    System.Windows.Forms.Application.DoEvents()
+                Loop
             Else
                 MessageBox.Show("起動に失敗しました。", "エラー", MessageBoxButtons.OK)
             End If
@@ -488,7 +498,9 @@ Partial Public Class Form1
             pro.StartInfo = pi
             If pro.Start() Then
                 'プロセスの終了を待機（必要なし時は記載しない）
-                pro.WaitForExit()
+                Do Until pro.WaitForExit(100)
+                    System.Windows.Forms.Application.DoEvents()
+                Loop
             Else
                 MessageBox.Show("起動に失敗しました。", "エラー", MessageBoxButtons.OK)
             End If
@@ -510,7 +522,9 @@ Partial Public Class Form1
             pro.StartInfo = pi
             If pro.Start() Then
                 'プロセスの終了を待機（必要なし時は記載しない）
-                pro.WaitForExit()
+                Do Until pro.WaitForExit(100)
+                    System.Windows.Forms.Application.DoEvents()
+                Loop
             Else
                 MessageBox.Show("起動に失敗しました。", "エラー", MessageBoxButtons.OK)
             End If

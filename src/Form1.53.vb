@@ -484,8 +484,10 @@ Partial Public Class Form1
 
             myProcess.StartInfo = myProcessStartInfo
             If myProcess.Start() = True Then
-                ' Blocks this form until the viewer process exits.
-                myProcess.WaitForExit()
+                ' Waits for the viewer process to exit; DoEvents keeps this form responding.
+                Do Until myProcess.WaitForExit(100)
+                    System.Windows.Forms.Application.DoEvents()
+                Loop
 
             Else
                 MessageBox.Show("起動に失敗しました。", "エラー", MessageBoxButtons.OK)
@@ -518,7 +520,9 @@ Partial Public Class Form1
 
             myProcess.StartInfo = myProcessStartInfo
             If myProcess.Start() = True Then
-                myProcess.WaitForExit()
+                Do Until myProcess.WaitForExit(100)
+                    System.Windows.Forms.Application.DoEvents()
+                Loop
 
             Else
                 MessageBox.Show("起動に失敗しました。", "エラー", MessageBoxButtons.OK)
@@ -547,7 +551,9 @@ Partial Public Class Form1
 
             myProcess.StartInfo = myProcessStartInfo
             If myProcess.Start() = True Then
-                myProcess.WaitForExit()
+                Do Until myProcess.WaitForExit(100)
+                    System.Windows.Forms.Application.DoEvents()
+                Loop
 
             Else
                 MessageBox.Show("起動に失敗しました。", "エラー", MessageBoxButtons.OK)
@@ -576,7 +582,9 @@ Partial Public Class Form1
 
             myProcess.StartInfo = myProcessStartInfo
             If myProcess.Start() = True Then
-                myProcess.WaitForExit()
+                Do Until myProcess.WaitForExit(100)
+                    System.Windows.Forms.Application.DoEvents()
+                Loop
 
             Else
                 MessageBox.Show("起動に失敗しました。", "エラー", MessageBoxButtons.OK)
@@ -605,7 +613,9 @@ Partial Public Class Form1
 
             myProcess.StartInfo = myProcessStartInfo
             If myProcess.Start() = True Then
-                myProcess.WaitForExit()
+                Do Until myProcess.WaitForExit(100)
+                    System.Windows.Forms.Application.DoEvents()
+                Loop
 
             Else
                 MessageBox.Show("起動に失敗しました。", "エラー", MessageBoxButtons.OK)
@@ -633,7 +643,9 @@ Partial Public Class Form1
 
             myProcess.StartInfo = myProcessStartInfo
             If myProcess.Start() = True Then
-                myProcess.WaitForExit()
+                Do Until myProcess.WaitForExit(100)
+                    System.Windows.Forms.Application.DoEvents()
+                Loop
 
             Else
                 MessageBox.Show("起動に失敗しました。", "エラー", MessageBoxButtons.OK)
@@ -661,7 +673,9 @@ Partial Public Class Form1
 
             myProcess.StartInfo = myProcessStartInfo
             If myProcess.Start() = True Then
-                myProcess.WaitForExit()
+                Do Until myProcess.WaitForExit(100)
+                    System.Windows.Forms.Application.DoEvents()
+                Loop
 
             Else
                 MessageBox.Show("起動に失敗しました。", "エラー", MessageBoxButtons.OK)

@@ -46,8 +46,8 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Opens the reference PDF through its file association. WaitForExit blocks this form until
-    ''' that process ends.
+    ''' Opens the reference PDF through its file association. The wait loop keeps this form
+    ''' responding until that process ends.
     ''' </summary>
     Private Sub maininc_chi_edu_school_test_val_btn1_Click(sender As System.Object, e As System.EventArgs) Handles maininc_chi_edu_school_test_val_btn1.Click
 
@@ -74,7 +74,9 @@ Partial Public Class Form1
             '	プロセスを起動する(true)か、判断する
             If p.Start() = True Then
                 '	プロセス終了まで待機。
-                p.WaitForExit()
+                Do Until p.WaitForExit(100)
+                    System.Windows.Forms.Application.DoEvents()
+                Loop
 
             Else
                 MessageBox.Show("起動に失敗しました。", "エラー", MessageBoxButtons.OK)

@@ -355,9 +355,11 @@ Partial Public Class Form1
             End With
             proc.StartInfo = p
             ' False means no new process was started, which can also happen when an already
-            ' running viewer takes the file. WaitForExit blocks this form until the viewer closes.
+            ' running viewer takes the file. The wait loop keeps this form responding meanwhile.
             If proc.Start() = True Then
-                proc.WaitForExit()
+                Do Until proc.WaitForExit(100)
+                    System.Windows.Forms.Application.DoEvents()
+                Loop
             Else
                 MessageBox.Show("起動に失敗しました。", _
                     "エラー", MessageBoxButtons.OK)
@@ -383,7 +385,9 @@ Partial Public Class Form1
             End With
             proc.StartInfo = p
             If proc.Start() = True Then
-                proc.WaitForExit()
+                Do Until proc.WaitForExit(100)
+                    System.Windows.Forms.Application.DoEvents()
+                Loop
             Else
                 MessageBox.Show("起動に失敗しました。", _
                     "エラー", MessageBoxButtons.OK)
@@ -409,7 +413,9 @@ Partial Public Class Form1
             End With
             proc.StartInfo = p
             If proc.Start() = True Then
-                proc.WaitForExit()
+                Do Until proc.WaitForExit(100)
+                    System.Windows.Forms.Application.DoEvents()
+                Loop
             Else
                 MessageBox.Show("起動に失敗しました。", _
                     "エラー", MessageBoxButtons.OK)
@@ -435,7 +441,9 @@ Partial Public Class Form1
             End With
             proc.StartInfo = p
             If proc.Start() = True Then
-                proc.WaitForExit()
+                Do Until proc.WaitForExit(100)
+                    System.Windows.Forms.Application.DoEvents()
+                Loop
             Else
                 MessageBox.Show("起動に失敗しました。", _
                     "エラー", MessageBoxButtons.OK)
@@ -461,7 +469,9 @@ Partial Public Class Form1
             End With
             proc.StartInfo = p
             If proc.Start() = True Then
-                proc.WaitForExit()
+                Do Until proc.WaitForExit(100)
+                    System.Windows.Forms.Application.DoEvents()
+                Loop
             Else
                 MessageBox.Show("起動に失敗しました。", _
                     "エラー", MessageBoxButtons.OK)
@@ -487,7 +497,9 @@ Partial Public Class Form1
             End With
             proc.StartInfo = p
             If proc.Start() = True Then
-                proc.WaitForExit()
+                Do Until proc.WaitForExit(100)
+                    System.Windows.Forms.Application.DoEvents()
+                Loop
             Else
                 MessageBox.Show("起動に失敗しました。", _
                     "エラー", MessageBoxButtons.OK)
@@ -513,7 +525,9 @@ Partial Public Class Form1
             End With
             proc.StartInfo = p
             If proc.Start() = True Then
-                proc.WaitForExit()
+                Do Until proc.WaitForExit(100)
+                    System.Windows.Forms.Application.DoEvents()
+                Loop
             Else
                 MessageBox.Show("起動に失敗しました。", _
                     "エラー", MessageBoxButtons.OK)
