@@ -42,6 +42,8 @@ Partial Public Class Form1
         Dim uv_sum As Double
         Dim year_of As Double
         Dim i As Integer
+        Dim college_total As Double
+        Double.TryParse(Me.chi_edu_college_school_val1.Text, college_total)
 
         ' Each (0) below assumes its query returned at least one row; an empty table throws
         ' instead of skipping.
@@ -78,9 +80,8 @@ Partial Public Class Form1
                             ' year. The entered total is spread evenly over the remaining years
                             ' and rounded up. Example: 2,000,000 with school_age 4 and grade 3
                             ' leaves 2 years of 1,000,000. If grade exceeds school_age, both
-                            ' values stay 0. CDbl throws InvalidCastException when the text box
-                            ' holds no number.
-                            first_year_val = Math.Ceiling(CDbl(Me.chi_edu_college_school_val1.Text) / Convert.ToDouble(ui_dt(0).school_age - ch_e_dt(0).sch_status_grade + 1))
+                            ' values stay 0.
+                            first_year_val = Math.Ceiling(college_total / Convert.ToDouble(ui_dt(0).school_age - ch_e_dt(0).sch_status_grade + 1))
                             second_year_val = first_year_val
                         End If
                     Else
@@ -89,8 +90,8 @@ Partial Public Class Form1
                             ' With 仕送り, send_money is added to every year's amount, both in each
                             ' share and in uni_sum.
                             uni_sum = Convert.ToDouble(ui_dt(0).first_year_money + ui_dt(0).send_money + (ui_dt(0).next_year_money + ui_dt(0).send_money) * (ui_dt(0).school_age - 1))
-                            first_year_val = Math.Ceiling(CDbl(Me.chi_edu_college_school_val1.Text) * Convert.ToDouble(ui_dt(0).first_year_money + ui_dt(0).send_money) / uni_sum)
-                            second_year_val = Math.Ceiling(CDbl(Me.chi_edu_college_school_val1.Text) * Convert.ToDouble(ui_dt(0).next_year_money + ui_dt(0).send_money) / uni_sum)
+                            first_year_val = Math.Ceiling(college_total * Convert.ToDouble(ui_dt(0).first_year_money + ui_dt(0).send_money) / uni_sum)
+                            second_year_val = Math.Ceiling(college_total * Convert.ToDouble(ui_dt(0).next_year_money + ui_dt(0).send_money) / uni_sum)
                         Else
                             ' The entered total is split in proportion to the master's first-year
                             ' and later-year amounts, each rounded up, so the years can add to
@@ -98,21 +99,21 @@ Partial Public Class Form1
                             ' school_age 4 gives uni_sum 2,600,000. An entered 1,300,000 then
                             ' gives 400,000 for the first year and 300,000 for each later year.
                             uni_sum = Convert.ToDouble(ui_dt(0).first_year_money + ui_dt(0).next_year_money * (ui_dt(0).school_age - 1))
-                            first_year_val = Math.Ceiling(CDbl(Me.chi_edu_college_school_val1.Text) * Convert.ToDouble(ui_dt(0).first_year_money) / uni_sum)
-                            second_year_val = Math.Ceiling(CDbl(Me.chi_edu_college_school_val1.Text) * Convert.ToDouble(ui_dt(0).next_year_money) / uni_sum)
+                            first_year_val = Math.Ceiling(college_total * Convert.ToDouble(ui_dt(0).first_year_money) / uni_sum)
+                            second_year_val = Math.Ceiling(college_total * Convert.ToDouble(ui_dt(0).next_year_money) / uni_sum)
                         End If
                     End If
                 Else
                     ' This is the same proportional split, used for every status other than 大学.
                     If ch_e_dt(0).area_mno = "仕送り" Then
                         uni_sum = Convert.ToDouble(ui_dt(0).first_year_money + ui_dt(0).send_money + (ui_dt(0).next_year_money + ui_dt(0).send_money) * (ui_dt(0).school_age - 1))
-                        first_year_val = Math.Ceiling(CDbl(Me.chi_edu_college_school_val1.Text) * Convert.ToDouble(ui_dt(0).first_year_money + ui_dt(0).send_money) / uni_sum)
-                        second_year_val = Math.Ceiling(CDbl(Me.chi_edu_college_school_val1.Text) * Convert.ToDouble(ui_dt(0).next_year_money + ui_dt(0).send_money) / uni_sum)
+                        first_year_val = Math.Ceiling(college_total * Convert.ToDouble(ui_dt(0).first_year_money + ui_dt(0).send_money) / uni_sum)
+                        second_year_val = Math.Ceiling(college_total * Convert.ToDouble(ui_dt(0).next_year_money + ui_dt(0).send_money) / uni_sum)
 
                     Else
                         uni_sum = Convert.ToDouble(ui_dt(0).first_year_money + ui_dt(0).next_year_money * (ui_dt(0).school_age - 1))
-                        first_year_val = Math.Ceiling(CDbl(Me.chi_edu_college_school_val1.Text) * Convert.ToDouble(ui_dt(0).first_year_money) / uni_sum)
-                        second_year_val = Math.Ceiling(CDbl(Me.chi_edu_college_school_val1.Text) * Convert.ToDouble(ui_dt(0).next_year_money) / uni_sum)
+                        first_year_val = Math.Ceiling(college_total * Convert.ToDouble(ui_dt(0).first_year_money) / uni_sum)
+                        second_year_val = Math.Ceiling(college_total * Convert.ToDouble(ui_dt(0).next_year_money) / uni_sum)
                     End If
                 End If
             End If
@@ -278,10 +279,10 @@ Partial Public Class Form1
                 End If
             End If
 
-            ' For a child not yet at university (empty status, 小学校, 中学校 or 高校), this block runs
-            ' after the grade blocks. It reassigns every slot they could set, under the same
-            ' school_age tests, so for these statuses only this block decides what is saved.
-            If ch_e_dt(0).sch_status_mno = "" Or ch_e_dt(0).sch_status_mno = "小学校" Or ch_e_dt(0).sch_status_mno = "中学校" Or ch_e_dt(0).sch_status_mno = "高校" Then
+            ' For a child not yet at university (empty status, 幼稚園, 小学校, 中学校 or 高校), this
+            ' block runs after the grade blocks. It reassigns every slot they could set, under the
+            ' same school_age tests, so for these statuses only this block decides what is saved.
+            If ch_e_dt(0).sch_status_mno = "" Or ch_e_dt(0).sch_status_mno = "幼稚園" Or ch_e_dt(0).sch_status_mno = "小学校" Or ch_e_dt(0).sch_status_mno = "中学校" Or ch_e_dt(0).sch_status_mno = "高校" Then
                 Dim fam_bthd As Double
                 Dim enter_year_of As Double
                 ' If fam_birthday is null, fam_bthd stays 0, so enter_year_of becomes 19, or 20

@@ -118,6 +118,7 @@ Public Class Form1ChildrenAndScenarioTests
         '幼稚園2年と記録された子（基準日 2024/04/01 に4歳）。小学校まで3年、高校まで12年、大学まで15年
         AddChild(2, "山田 花子", "子供２", "2019/05/01", 4)
         Exec("INSERT INTO child_edu_tbl (family_no, fami_pat_no, child_edu_no, child_edu_fs_no, sch_status_mno, sch_status_grade) VALUES (1, 1, 2, '山田 花子', '幼稚園', 2)")
+        Exec("INSERT INTO child_edu_tbl (family_no, fami_pat_no, child_edu_no, child_edu_fs_no, sch_status_mno, sch_status_grade) VALUES (1, 1, 1, '山田 花子', '幼稚園', 2)")
         Exec("UPDATE increase_budget_pay_tbl SET education_up_per = 2 WHERE family_no = 1 AND fami_pat_no = 1")
         Dim f = OpenForm1()
         SelectTab(f, f.child_lifeeve_tab)
@@ -126,6 +127,9 @@ Public Class Form1ChildrenAndScenarioTests
         Type(f.chi_edu_ele_school_val2, "1950000", f.chi_edu_mid_school_val2)
         Type(f.chi_edu_high_school_val2, "1420000", f.chi_edu_mid_school_val2)
         Type(f.chi_edu_college_school_val2, "2440000", f.chi_edu_mid_school_val2)
+        '一人目の欄の大学（Form1.2）も幼稚園を入学前として扱う
+        Type(f.chi_edu_college_school_val1, "2440000", f.chi_edu_mid_school_val1)
+        Assert.Equal(CInt(820000 * 1.02 ^ 15), CInt(Scalar("SELECT uni1_upval FROM child_edu_tbl WHERE family_no = 1 AND fami_pat_no = 1 AND child_edu_no = 1")))
         Dim where As String = " FROM child_edu_tbl WHERE family_no = 1 AND fami_pat_no = 1 AND child_edu_no = 2"
         Assert.Equal(350000, CInt(Scalar("SELECT ele1_val" & where)))
         Assert.Equal(CInt(350000 * 1.02 ^ 3), CInt(Scalar("SELECT ele1_upval" & where)))
