@@ -17,6 +17,8 @@ Partial Public Class Form1
         ' database rather than from MoneyDataSet, so they see the value just entered.
         eme_chi_edu_tbl3_1BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MoneyDataSet)
+        Dim input_val As Double
+        Double.TryParse(maininc_chi_edu_college_school_val1.Text, input_val)
         ' Each (0) index below requires at least one row in its table. The two selection text
         ' boxes must hold integers, or the cast throws.
         Dim eme_chi_edu_tbl3_1 As moneyDataSet.eme_chi_edu_tbl3_1DataTable = Me.Eme_chi_edu_tbl3_1TableAdapter.GetData(New System.Nullable(Of Integer)(CType(plan_sel_family_no.Text, Integer)), New System.Nullable(Of Integer)(CType(sel_fami_pat_no.Text, Integer)))
@@ -77,8 +79,7 @@ Partial Public Class Form1
                             ' the total evenly, rounding up. Example: a four-year course in grade
                             ' 2 leaves 3 years, so 3,000,001 gives 1,000,001 per year.
                             up_cou = mst_school(0).school_age - eme_chi_edu_tbl3_1(0).sch_status_grade + 1
-                            ' The text converts implicitly, so a non-numeric entry throws.
-                            get_par_a1 = Math.Ceiling(maininc_chi_edu_college_school_val1.Text / CDbl(up_cou))
+                            get_par_a1 = Math.Ceiling(input_val / CDbl(up_cou))
                             get_par_a2 = get_par_a1
                         End If
                     Else
@@ -91,12 +92,12 @@ Partial Public Class Form1
                             ' slightly more than the entered figure. If bas_val is 0, the Double
                             ' result is infinite or not a number, and the later CDec call throws.
                             bas_val = CDbl(mst_school(0).first_year_money + mst_school(0).send_money + (mst_school(0).next_year_money + mst_school(0).send_money) * (mst_school(0).school_age - 1))
-                            get_par_a1 = Math.Ceiling(maininc_chi_edu_college_school_val1.Text * CDbl(mst_school(0).first_year_money + mst_school(0).send_money) / bas_val)
-                            get_par_a2 = Math.Ceiling(maininc_chi_edu_college_school_val1.Text * CDbl(mst_school(0).next_year_money + mst_school(0).send_money) / bas_val)
+                            get_par_a1 = Math.Ceiling(input_val * CDbl(mst_school(0).first_year_money + mst_school(0).send_money) / bas_val)
+                            get_par_a2 = Math.Ceiling(input_val * CDbl(mst_school(0).next_year_money + mst_school(0).send_money) / bas_val)
                         Else
                             bas_val = CDbl(mst_school(0).first_year_money + mst_school(0).next_year_money * (mst_school(0).school_age - 1))
-                            get_par_a1 = Math.Ceiling(maininc_chi_edu_college_school_val1.Text * CDbl(mst_school(0).first_year_money) / bas_val)
-                            get_par_a2 = Math.Ceiling(maininc_chi_edu_college_school_val1.Text * CDbl(mst_school(0).next_year_money) / bas_val)
+                            get_par_a1 = Math.Ceiling(input_val * CDbl(mst_school(0).first_year_money) / bas_val)
+                            get_par_a2 = Math.Ceiling(input_val * CDbl(mst_school(0).next_year_money) / bas_val)
                         End If
                     End If
                 Else
@@ -104,12 +105,12 @@ Partial Public Class Form1
                     ' feeds the branch for a child not yet at university.
                     If eme_chi_edu_tbl3_1(0).area_mno = "仕送り" Then
                         bas_val = CDbl(mst_school(0).first_year_money + mst_school(0).send_money + (mst_school(0).next_year_money + mst_school(0).send_money) * (mst_school(0).school_age - 1))
-                        get_par_a1 = Math.Ceiling(maininc_chi_edu_college_school_val1.Text * CDbl(mst_school(0).first_year_money + mst_school(0).send_money) / bas_val)
-                        get_par_a2 = Math.Ceiling(maininc_chi_edu_college_school_val1.Text * CDbl(mst_school(0).next_year_money + mst_school(0).send_money) / bas_val)
+                        get_par_a1 = Math.Ceiling(input_val * CDbl(mst_school(0).first_year_money + mst_school(0).send_money) / bas_val)
+                        get_par_a2 = Math.Ceiling(input_val * CDbl(mst_school(0).next_year_money + mst_school(0).send_money) / bas_val)
                     Else
                         bas_val = CDbl(mst_school(0).first_year_money + mst_school(0).next_year_money * (mst_school(0).school_age - 1))
-                        get_par_a1 = Math.Ceiling(maininc_chi_edu_college_school_val1.Text * CDbl(mst_school(0).first_year_money) / bas_val)
-                        get_par_a2 = Math.Ceiling(maininc_chi_edu_college_school_val1.Text * CDbl(mst_school(0).next_year_money) / bas_val)
+                        get_par_a1 = Math.Ceiling(input_val * CDbl(mst_school(0).first_year_money) / bas_val)
+                        get_par_a2 = Math.Ceiling(input_val * CDbl(mst_school(0).next_year_money) / bas_val)
                     End If
                 End If
             End If
@@ -262,7 +263,7 @@ Partial Public Class Form1
                 End If
             End If
             '何も入っていない
-            If eme_chi_edu_tbl3_1(0).sch_status_mno = "" Or eme_chi_edu_tbl3_1(0).sch_status_mno = "小学校" Or eme_chi_edu_tbl3_1(0).sch_status_mno = "中学校" Or eme_chi_edu_tbl3_1(0).sch_status_mno = "高校" Then
+            If eme_chi_edu_tbl3_1(0).sch_status_mno = "" Or eme_chi_edu_tbl3_1(0).sch_status_mno = "幼稚園" Or eme_chi_edu_tbl3_1(0).sch_status_mno = "小学校" Or eme_chi_edu_tbl3_1(0).sch_status_mno = "中学校" Or eme_chi_edu_tbl3_1(0).sch_status_mno = "高校" Then
                 ' This block runs after the grade blocks and overwrites every slot they set. With
                 ' no birthday on file, get_per starts at 0, so only the base-date adjustment
                 ' applies.
