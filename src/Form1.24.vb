@@ -274,7 +274,7 @@ Partial Public Class Form1
                                 Else
                                     interest_rate = 0
                                 End If
-                                Dim sel_val As Double
+                                Dim sel_val As Double = 0
                                 Dim sel_res1 As Double
                                 If Not tbl_fill_house(house_ro).Ishouse_rep_mnoNull And Not tbl_fill_house(house_ro).Ispay_yearNull Then
                                     If tbl_fill_house(house_ro).house_rep_mno = "元利均等" And tbl_fill_house(house_ro).pay_year <> 0 Then

@@ -337,7 +337,7 @@ Partial Public Class Form1
                                 Else
                                     interest_rate = 0
                                 End If
-                                Dim hyou_val_y2 As Double
+                                Dim hyou_val_y2 As Double = 0
                                 Dim monthly_payment1 As Double
                                 If Not Eme_house_checkdata(Eme_house_checkdata_create_num).Ishouse_rep_mnoNull And Not Eme_house_checkdata(Eme_house_checkdata_create_num).Ispay_yearNull Then
                                     If Eme_house_checkdata(Eme_house_checkdata_create_num).house_rep_mno = "元利均等" And Eme_house_checkdata(Eme_house_checkdata_create_num).pay_year <> 0 Then

@@ -203,9 +203,10 @@ Partial Public Class Form1
                 ' The loop walks house_tbl, a separate table from GetData. The Fill calls inside
                 ' refresh the grid's table without changing the rows being walked.
                 For ret = 0 To (house_tbl.Rows.Count - 1)
-                    ' This total is reset for each home. fami_all_val and fami_all_house_val keep
-                    ' adding across all homes to give the overall total.
+                    ' This total and the yearly loan payment are reset for each home. fami_all_val
+                    ' and fami_all_house_val keep adding across all homes to give the overall total.
                     house_all_val_ck = 0
+                    pay_price = 0
                     ' Rows without house_no add nothing to any total and are not written back.
                     If house_tbl.Item(ret).Ishouse_noNull = False Then
 

@@ -2147,6 +2147,7 @@ Partial Public Class Form1
 
                 For ret = 0 To (house_tbl.Rows.Count - 1)
                     house_all_val_ck = 0
+                    pay_price = 0
                     If house_tbl.Item(ret).Ishouse_noNull = False Then
 
                         If house_tbl.Item(ret).Isdown_paymentNull = False Then

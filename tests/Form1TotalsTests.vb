@@ -65,6 +65,29 @@ Public Class Form1TotalsTests
     End Sub
 
     <Fact>
+    Public Sub Scenario_house_without_repayment_method_adds_no_loan_payment()
+        '1軒目は元利均等で 1000 を10年（年 100）、2軒目は返済方法が無いので返済額は無い
+        Exec("INSERT INTO fam_stru_tbl (family_no, fami_pat_no, fam_stru_no, fam_name, relation_mno, fam_birthday, sex_mno, age) VALUES (1, 1, 2, '山田 花子', '配偶者', '1984/01/10', '女', 40)")
+        For no As Integer = 1 To 4
+            Exec("INSERT INTO eme_house_tbl (family_no, fami_pat_no, emergency_pat_no, house_no, sche_year, sche_val, house_rep_mno, pay_year, all_val) VALUES (1, 1, " & no & ", 1, 0, 1000, '元利均等', 10, 1)")
+            Exec("INSERT INTO eme_house_tbl (family_no, fami_pat_no, emergency_pat_no, house_no, sche_year, sche_val, pay_year, all_val) VALUES (1, 1, " & no & ", 2, 0, 1000, 10, 1)")
+        Next
+        Dim f = OpenForm1()
+        For Each s As Object() In {New Object() {f.maineme_future_lifeeve_tab, f.maineme_house_datalist}, New Object() {f.subeme_future_lifeeve_tab, f.subeme_house_datalist},
+                                   New Object() {f.maininc_future_lifeeve_tab, f.maininc_house_datalist}, New Object() {f.subinc_future_lifeeve_tab, f.subinc_house_datalist}}
+            f.main_program_tabcontrol.SelectedTab = s(0)
+            Application.DoEvents()
+            TypeCell(s(1), "mortgage_rem_rate", 0, "100")
+        Next
+        For no As Integer = 1 To 4
+            Dim where As String = " FROM eme_house_tbl WHERE emergency_pat_no = " & no & " AND house_no = "
+            Assert.Equal(1000, CInt(Scalar("SELECT all_val" & where & "1")))
+            Assert.Equal(0, CInt(Scalar("SELECT all_val" & where & "2")))
+        Next
+        Assert.Empty(Messages)
+    End Sub
+
+    <Fact>
     Public Sub Emergency_insurance_contract_age_and_totals_follow_the_contract_year()
         Dim f = OpenForm1()
         f.main_program_tabcontrol.SelectedTab = f.emergency_tab
