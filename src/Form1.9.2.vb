@@ -151,10 +151,9 @@ Partial Public Class Form1
                             go_dep_data(excel_sheet_no) = go_dep_data(excel_sheet_no) + From_to_tblTAdapter(i).val
                         Else
                             Dim from_no As Integer = (From_to_tblTAdapter(i).year - excel_max_year)     ''年によって配列のインデックスを求める
-                            ' A recurring amount runs from its start index through year − age +
-                            ' 100 − age. At age 40 and year 45 that is index 5 to 65, and the end
-                            ' must stay at or below 99.
-                            Dim to_no As Integer = From_to_tblTAdapter(i).year - excel_max_year + 100 - now_age_val1
+                            ' A recurring amount runs from its start index through 100 − age. At
+                            ' age 40 and year 45 that is index 5 to 60.
+                            Dim to_no As Integer = 100 - excel_max_year     '100 - 寿命
                             For go_dep_data_flg_cou = from_no To to_no
                                 go_dep_data_flg(go_dep_data_flg_cou) = go_dep_data_flg_cou
                                 go_dep_data(go_dep_data_flg_cou) = go_dep_data(go_dep_data_flg_cou) + From_to_tblTAdapter(i).val

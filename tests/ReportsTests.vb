@@ -208,6 +208,17 @@ Public Class ReportsTests
     End Sub
 
     <Fact>
+    Public Sub FlowStock_books_a_recurring_transfer_up_to_age_100_when_it_starts_late()
+        '④ から 利子・配当・不動産 へ、本人 90 歳（2071 年、47 年後）から毎年 10
+        Exec("INSERT INTO from_to_tbl (family_no, fami_pat_no, from_to_no, from_no, to_no, val, flg, [year]) VALUES (1, 1, 1, '④', '利子・配当・不動産', 10, 2, 90)")
+        Dim f = OpenForm1()
+        f.flow_stock_btn.PerformClick()
+
+        Dim doc = Book("flow_stock.xls")
+        Assert.Equal("-290", Cell(doc, 1, 58, 4))   '2071 年：利子 10 − 生活費 300
+    End Sub
+
+    <Fact>
     Public Sub Cover_writes_the_family_and_pattern_heading()
         Dim f = OpenForm1()
         f.Cover_btn.PerformClick()
