@@ -17,7 +17,7 @@ Partial Public Class SyvolioExcel
         ' or a data row dated before base_date, throws.
         Dim hatu_date As Double = CDbl(Mee.family_age_status_r("本人", 100))
         Dim haz_year As Double = hatu_date - base_date
-        Dim hon_age As Integer
+        Dim hon_age As Integer = 1
 
         ' The header covers 60 years, in columns F onward. Column = year offset + 6, the same
         ' mapping every row below uses.
@@ -45,8 +45,8 @@ Partial Public Class SyvolioExcel
                     If fam_s_ds(r).Isfam_nameNull And fam_s_ds(r).age = 0 Then xlSheet.Cells(r + 7, 6) = ""
 
                     If Not fam_s_ds(r).Isrelation_mnoNull() Then
-                        ' If no member has relation 本人 with an age, hon_age stays 0 and start_age
-                        ' becomes 0. That pushes the age-offset loops below to index 100.
+                        ' If no member has relation 本人 with an age, hon_age stays 1, so the
+                        ' age-offset loops below end at index 99.
                         If fam_s_ds(r).relation_mno = "本人" Then
                             hon_age = fam_s_ds(r).age
                         End If

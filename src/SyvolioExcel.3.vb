@@ -38,7 +38,7 @@ Partial Public Class SyvolioExcel
         Dim fam_st_name As String = ""
         Dim Fam_stru_tbl As moneyDataSet.fam_stru_tblDataTable
 
-        Dim Hummei_tani_cage As Integer
+        Dim Hummei_tani_cage As Integer = 1
         Dim pat_cage As Integer
 
         Fam_stru_tbl = Mee.Fam_stru_tblTableAdapter.GetData(CInt(plan_sel_family_no.Text), CInt(sel_fami_pat_no.Text))
@@ -99,7 +99,8 @@ Partial Public Class SyvolioExcel
 
         ' Hummei_tani_sageyy is the "本人" age and offsets the from_to years below. Hummei_tani_sage
         ' is the "配偶者" age when a named "配偶者" row exists, otherwise the "本人" age, and it sets the
-        ' end of the year loops. Both stay 0 if no matching row exists.
+        ' end of the year loops. With no matching row the "本人" age stays 1 and the "配偶者"
+        ' age 0.
         Hummei_tani_sageyy = Hummei_tani_cage
 
         If fam_st_name = "" Then

@@ -46,11 +46,11 @@ Partial Public Class SyvolioExcel
 
     Dim fdt0 As moneyDataSet.fam_stru_tblDataTable = Mee.Fam_stru_tblTableAdapter.GetData(plan_sel_family_no.Text, sel_fami_pat_no.Text)
     Dim row_count1 As Integer
-    Dim main_age As Integer
+    Dim main_age As Integer = 1
     If fdt0.Rows.Count > 0 Then
 
       ' At most six members are listed, in rows 7 to 12. A 本人 row past the sixth is ignored,
-      ' leaving main_age at 0 and main_yb_name empty.
+      ' leaving main_age at 1 and main_yb_name empty.
       If fdt0.Rows.Count > 6 Then
         row_count1 = 6
       Else

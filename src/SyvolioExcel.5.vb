@@ -24,7 +24,7 @@ Partial Public Class SyvolioExcel
         ' The head's year at 100 bounds every year-range query and loop below.
         Dim end_year As Double = CDbl(Mee.family_age_status_r("本人", 100))
         Dim st_ageget As Double = end_year - now_year
-        Dim head_age As Integer
+        Dim head_age As Integer = 1
         Dim yy_fit_sp_t As Integer
         Dim b_age03 As Integer
 
@@ -68,7 +68,7 @@ Partial Public Class SyvolioExcel
                     End If
                     If Not fam_stru_tbl.Item(f1_1).Isrelation_mnoNull Then
                         If fam_stru_tbl.Item(f1_1).relation_mno = "本人" Then
-                            ' head_age stays 0 when no head row has an age.
+                            ' head_age stays 1 when no head row has an age.
                             head_age = fam_stru_tbl.Item(f1_1).age
                         End If
                     End If

@@ -50,7 +50,7 @@ Partial Public Class SyvolioExcel
         '<OK>
         Dim name1 As String = ""
         Dim name2 As String = ""
-        Dim age13 As Integer
+        Dim age13 As Integer = 1
         Dim age14 As Integer
 
         Dim fam_str1 As moneyDataSet.fam_stru_tblDataTable
@@ -87,7 +87,8 @@ Partial Public Class SyvolioExcel
                     End If
                     If (fam_str1(i).Isrelation_mnoNull = False) Then
                         If (fam_str1(i).relation_mno = "本人") Then
-                            ' The ages of 本人 and 配偶者 stay 0 when no member has that relation.
+                            ' The age of 本人 stays 1, and that of 配偶者 0, when no member
+                            ' has that relation.
                             age13 = fam_str1(i).age
                         ElseIf (fam_str1(i).relation_mno = "配偶者") Then
                             age14 = fam_str1(i).age

@@ -219,6 +219,20 @@ Public Class ReportsTests
     End Sub
 
     <Fact>
+    Public Sub CashFlow_and_saving_graphs_write_their_books_when_the_family_has_no_self_row()
+        '家族の表の本人の行を消し、配偶者だけが残る
+        Exec("DELETE FROM fam_stru_tbl WHERE relation_mno = '本人'")
+        Dim f = OpenForm1()
+        f.cash_flow_btn.PerformClick()
+        For Each tab As TabPage In {f.maineme_future_lifeeve_tab, f.subeme_future_lifeeve_tab, f.maininc_future_lifeeve_tab, f.subinc_future_lifeeve_tab}
+            f.main_program_tabcontrol.SelectedTab = tab
+            Application.DoEvents()
+            f.saving_graph_btn.PerformClick()
+        Next
+        Assert.Empty(Messages)
+    End Sub
+
+    <Fact>
     Public Sub Cover_writes_the_family_and_pattern_heading()
         Dim f = OpenForm1()
         f.Cover_btn.PerformClick()
